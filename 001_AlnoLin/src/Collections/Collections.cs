@@ -1,0 +1,26 @@
+using System.Linq;
+using AlnoLin.Exceptions;
+using AlnoLin.Text;
+
+namespace AlnoLin.Collections
+{
+    /// <summary>
+    /// Represents types of collection operations.
+    /// </summary>
+    public enum CollectionListChangeAction
+    {
+        /// <summary>
+        /// Numeric values are fixed; handlers may switch on them, so new actions should be appended
+        /// rather than inserted.
+        /// </summary>
+        Add = 0,    // - Item added to collection.
+        Change = 1, // - Item changed in collection.
+        Remove = 2, // - Item removed from collection.
+        Clear = 3,  // - All items removed from collection (Clear method called).
+    }
+    /// <summary>
+    /// Protype of the event.
+    /// </summary>
+    public delegate void CollectionListChangeEventHandler(object oSenter, CollectionListChangeEventArgs oEvArgs);
+
+}

@@ -1,0 +1,51 @@
+using System;
+
+namespace AlnoLin.General
+{
+    public enum VariableGroupType
+    {
+        OtherType = 0,
+        Boolean = 1,
+        String = 2,
+        Numeric = 3,
+        DateTime = 4
+    }
+
+    /// <summary>
+    /// Unlike FieldEditAction this is not a flag set; exactly one behaviour applies at a time.
+    /// </summary>
+    public enum EditBoxAction
+    {
+        NoAction = 0,
+        ClearInFirstChar,
+        SelectAllText
+    }
+
+    /// <summary>
+    /// The combined members stand for case conversion plus a non-empty check as single choices,
+    /// since this enum cannot be OR-ed.
+    /// </summary>
+    public enum EditBoxPicture
+    {
+        NoControl = 0,
+        ConvertToUpper,
+        ConvertToLower,
+        ValueNotEmpty,
+        ToUpperValueNotEmpty,
+        ToLowerValueNotEmpty
+    }
+
+    /// <summary>
+    /// Flags: members combine bitwise, e.g. ClearInFirstChar | ValueNotEmpty = 5, so new members
+    /// need unused powers of two.
+    /// </summary>
+    [Flags]
+    public enum FieldEditAction
+    {
+        NoAction = 0,
+        ClearInFirstChar = 1,
+        SelectAllText = 2,
+        ValueNotEmpty = 4
+    }
+
+}

@@ -1,0 +1,12 @@
+namespace AlnoLin.IO
+{
+    /// <summary>
+    /// Values are fixed so a stored scale choice keeps pointing at the same model.
+    /// </summary>
+    public enum Scales
+    {
+        Elicom = 0,
+        Vedia_VDS = 1
+    }
+
+}

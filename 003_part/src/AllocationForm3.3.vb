@@ -1,0 +1,314 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Repository
+
+Partial Public NotInheritable Class AllocationForm3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Public LinkId As Integer
+    Public TitleSuffix As String
+    Public IgnoreAmountChange As Boolean
+    Private DocumentType As Int16
+    Public Sub ConfigureGrid()
+
+        ' Any failure, for example a missing column, leaves the remaining formatting steps undone
+        ' with no message.
+        Try
+            GetGroup43().Text = CallerVerifier.GetString2(-1142797190) & TitleSuffix
+            ' The query is built by concatenation. Only the integer DocumentType and LinkId are
+            ' inserted, so no quoting is needed.
+            DataAccess.BaseUrl = CallerVerifier.GetString2(-1142797277) & DocumentType.ToString & " and a.BaglantiId=" & LinkId.ToString & CallerVerifier.GetString2(-1142728005)
+            GetGrid44().DataSource = DataAccess2.FillDataTable(DataAccess.BaseUrl, CallerVerifier.GetString2(-1144099859))
+            ' Column "2074" holds the record id. It is hidden but still read by the open-row
+            ' handlers.
+            GetGridView45().Columns("2074").Visible = False
+            GridHelper.FormatAlternateNumericColumn(GetGridView45(), CallerVerifier.GetString2(-1144234618))
+            GridHelper.FormatNumericColumnRight(GetGridView45(), CallerVerifier.GetString2(-1144795576))
+            GridHelper.FormatNumericColumnRight(GetGridView45(), CallerVerifier.GetString2(-1142462952))
+            GridHelper.FormatNumericColumnRight(GetGridView45(), CallerVerifier.GetString2(-1143361819))
+            ' With ColumnAutoWidth on, the widths below act as relative proportions rather than
+            ' fixed pixels.
+            GetGridView45().OptionsView.ColumnAutoWidth = True
+            GetGridView45().Columns("2387").Width = 190
+            GetGridView45().Columns("2052").Width = 65
+            GetGridView45().Columns(CallerVerifier.GetString2(-1144234618)).Width = 60
+            GetGridView45().Columns(CallerVerifier.GetString2(-1144795576)).Width = 70
+            GetGridView45().Columns(CallerVerifier.GetString2(-1142462952)).Width = 70
+            GetGridView45().Columns("agjt").Width = 50
+            GetGridView45().Columns(CallerVerifier.GetString2(-1143361819)).Width = 52
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+#Disable Warning BC42105, BC42106 ' Fonksiyonun tüm yollarında değer döndürülmedi
+#Disable Warning BC42105, BC42106 ' Fonksiyonun tüm yollarında değer döndürülmedi
+    ''' <summary>
+    ''' IgnoreEditChange is a one-shot flag. The first event that sees it set clears it and returns,
+    ''' so a programmatic rate assignment in LoadEditors does not recalculate the rows again.
+    ''' </summary>
+    Private Sub OnEditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If IgnoreEditChange = True Then
+            IgnoreEditChange = False
+            Exit Sub
+        End If
+        RecalcRowsForTarget()
+        LoadEditors()
+    End Sub
+    ''' <summary>
+    ''' Rebases every item row of the current target from its stored rate to the rate in the editor.
+    ''' Example: value 350 at stored rate 35 gives 10, and at new rate 36 gives 360.
+    ''' </summary>
+    Private Sub RecalcRowsForTarget()
+        Dim rowIndex As Integer
+        Try
+            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+
+            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            ServiceRegistry.GetSlot08().GetItemGrid().BeginUpdate()
+            Dim roundedValue As Decimal
+            ' Rows with a null key are skipped, and only rows whose key equals TargetId are
+            ' changed.
+            For rowIndex = 0 To ServiceRegistry.GetSlot08().GetItemGridView().DataRowCount - 1
+                If ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, keyColumn) Is DBNull.Value Then Continue For
+                If ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, keyColumn) = TargetId Then
+                    ' GetRate still returns the old rate here, because ApplyRate runs only in the
+                    ' Finally block. Applying the rate before this loop would divide by the new
+                    ' rate and leave the values unchanged.
+                    roundedValue = Math.Round(ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, valueColumn) / ServiceRegistry.GetSlot08().GetRate(TargetId), FormLauncher.RoundingDigits)
+                    ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(rowIndex, valueColumn, Math.Round(roundedValue * AppHelper.ParseRoundedDecimal(GetRateEdit().EditValue, 8), FormLauncher.RoundingDigits))
+                End If
+            Next
+        Catch
+        Finally
+            ' Runs even when the loop fails. The stored rate then moves to the editor value
+            ' although some rows may not have been rebased.
+            ServiceRegistry.GetSlot08().ApplyRate(TargetId, AppHelper.ParseRoundedDecimal(GetRateEdit().EditValue, 8))
+            ' EndUpdate sits in Finally so the grid is always unlocked and repainted, even after
+            ' an exception.
+            ServiceRegistry.GetSlot08().GetItemGrid().EndUpdate()
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Spreads a new amount over the target's rows in proportion to each row's share of the current
+    ''' total.
+    ''' </summary>
+    Private Sub RedistributeRows()
+        Dim rowIndex As Integer
+        Dim newValue As Decimal
+        Try
+            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            Dim resultColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim amountColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144010416))
+            ServiceRegistry.GetSlot08().GetItemGrid().BeginUpdate()
+            ' The loop stops at the first exception, and rows after a failing row keep their old
+            ' values.
+            For rowIndex = 0 To ServiceRegistry.GetSlot08().GetItemGridView().DataRowCount - 1
+                If ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, keyColumn) Is DBNull.Value Then Continue For
+                If ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, keyColumn) = TargetId Then
+                    ' TextBox21 holds the target's total and SpinBox25 the amount. Example: total
+                    ' 1000, rate 10, new amount 120; a row with 250 gives 250*120 / (1000/10) =
+                    ' 300, before the division by the row's value column.
+                    newValue = Math.Round(Math.Round(ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(GetSpinBox25().EditValue, 8), FormLauncher.RoundingDigits) / (GetTextBox21().EditValue / GetRateEdit().EditValue), FormLauncher.RoundingDigits)
+                    newValue = Math.Round(newValue / ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, valueColumn), FormLauncher.RoundingDigits)
+                    ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(rowIndex, resultColumn, newValue)
+                    ServiceRegistry.GetSlot08().RecalculateRow(rowIndex)
+                End If
+            Next
+        Catch
+
+        Finally
+            ServiceRegistry.GetSlot08().GetItemGrid().EndUpdate()
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Fills the total boxes with sums over only the rows whose key equals TargetId. Each sum is
+    ''' rounded by the helper.
+    ''' </summary>
+    Public Sub LoadEditors()
+        Try
+            GetTextBox21().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            GetTextBox23().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            GetTextBox15().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            GetTextBox19().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            GetTextBox17().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            ' Set before assigning so the rate change event is swallowed. It is cleared after, in
+            ' case the value did not change and no event fired, so the next user edit is not lost.
+            IgnoreEditChange = True
+            GetRateEdit().EditValue = ServiceRegistry.GetSlot08().GetRate(TargetId)
+            IgnoreEditChange = False
+            IgnoreAmountChange = True
+            ' The amount is the total divided by the current rate, which is the inverse of the
+            ' scaling that RedistributeRows undoes. A zero rate makes this throw, and the Catch
+            ' leaves the amount box unchanged.
+            GetSpinBox25().EditValue = Math.Round(GetTextBox21().EditValue / GetRateEdit().EditValue, FormLauncher.RoundingDigits)
+            IgnoreAmountChange = False
+        Catch
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Uses the same one-shot flag pattern as OnEditValueChanged, guarded by IgnoreAmountChange in
+    ''' LoadEditors.
+    ''' </summary>
+    Private Sub OnAmountEditChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If IgnoreAmountChange = True Then
+            IgnoreAmountChange = False
+            Exit Sub
+        End If
+        RedistributeRows()
+        LoadEditors()
+    End Sub
+    Private Sub OpenFocusedRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Rows without an id in the hidden column "2074" open nothing.
+        If GetLinkGridView().GetRowCellValue(GetLinkGridView().FocusedRowHandle, GetLinkGridView().Columns("2074")) Is DBNull.Value Then Exit Sub
+        FormLauncher.OpenRepositoryLookUpGrid(Me, GetLinkGridView().GetRowCellValue(GetLinkGridView().FocusedRowHandle, GetLinkGridView().Columns("2074")), Nothing, String.Empty, Nothing, False, Nothing, GetLinkGridView(), Nothing, Nothing)
+    End Sub
+    Private Sub OnOpenRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OpenFocusedRow(Nothing, Nothing)
+    End Sub
+    ''' <summary>
+    ''' True only when the focused item row has a key greater than zero. A null key or any error
+    ''' yields False.
+    ''' </summary>
+    Private Function HasPositiveSelection() As Boolean
+        Try
+            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            If Not ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, keyColumn) Is DBNull.Value Then If ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, keyColumn) > 0 Then HasPositiveSelection = True Else HasPositiveSelection = False
+        Catch
+            HasPositiveSelection = False
+        End Try
+    End Function
+    ''' <summary>
+    ''' Refuses rows that already have a positive key, because they belong to a target.
+    ''' </summary>
+    Private Sub ApplyFocusedValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Dim roundedValue As Decimal
+            If HasPositiveSelection() Then
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142796345)), TranslationModule.Translate("1969"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
+            End If
+            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim selectedId As Integer = CInt(GetLinkGridView().GetRowCellValue(GetLinkGridView().FocusedRowHandle, GetLinkGridView().Columns("2074")))
+            ' The value is read before the link cell is set and written back afterwards, so the
+            ' row keeps its prior value, rounded, whatever setting the link does.
+            roundedValue = Math.Round(ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, valueColumn), FormLauncher.RoundingDigits)
+            ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, linkColumn, selectedId)
+            ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, valueColumn, roundedValue)
+        Catch
+        End Try
+    End Sub
+#Enable Warning BC42105, BC42106 ' Fonksiyonun tüm yollarında değer döndürülmedi
+#Enable Warning BC42105, BC42106 ' Fonksiyonun tüm yollarında değer döndürülmedi
+    ''' <summary>
+    ''' Each tab's data is loaded only when that tab is shown. Errors are swallowed so switching
+    ''' tabs never fails.
+    ''' </summary>
+    Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
+        Try
+            If e.Page Is GetTabPage12() Then
+                RefreshDetails()
+            ElseIf e.Page Is GetTabPage02() Then
+                LoadEntry()
+            ElseIf e.Page Is GetTabPage57() Then
+                OnRefreshClick(Nothing, Nothing)
+            End If
+        Catch
+        End Try
+
+    End Sub
+
+    Private Sub OpenSecondGridRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If GetGridView39().GetRowCellValue(GetGridView39().FocusedRowHandle, GetGridView39().Columns("2074")) Is DBNull.Value Then Exit Sub
+        FormLauncher.OpenGridDetail(Me, GetGridView39().GetRowCellValue(GetGridView39().FocusedRowHandle, GetGridView39().Columns("2074")), Nothing, String.Empty, Nothing, False, GetGridView39(), False, False, True)
+    End Sub
+    Private Sub OnSecondGridRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OpenSecondGridRow(Nothing, Nothing)
+    End Sub
+    Private Sub OpenFirstGridRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If GetGridView45().GetRowCellValue(GetGridView45().FocusedRowHandle, GetGridView45().Columns("2074")) Is DBNull.Value Then Exit Sub
+        FormLauncher.OpenGridDetail(Me, GetGridView45().GetRowCellValue(GetGridView45().FocusedRowHandle, GetGridView45().Columns("2074")), Nothing, String.Empty, Nothing, False, GetGridView39(), False, False, True)
+    End Sub
+    Private Sub OnFirstGridRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OpenFirstGridRow(Nothing, Nothing)
+    End Sub
+    Private Sub OnOpenRowDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Dim row As DataRow = GetGridView48().GetDataRow(GetGridView48().FocusedRowHandle)
+            ' Rows of kind 4 open the export dialog and all other kinds open the detail view.
+            If row("agkb") = 4 Then
+                FormLauncher.ShowGridExportDialog(Me, row("agjn"), GetGrid47(), String.Empty, Nothing, False, Nothing, GetGridView48())
+            Else
+                FormLauncher.OpenGridDetail(Me, row("agjn"), GetGrid47(), String.Empty, Nothing, False, GetGridView48(), False, False, True)
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub OnRecalcClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OnOpenRowDetail(Nothing, Nothing)
+    End Sub
+    Private Sub OnValidateAndOpen(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' The lookup is opened only after its current value passes validation.
+            If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().GetTargetLookUp(), String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, ServiceRegistry.GetSlot08().GetTargetLookUp().EditValue, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, "2074", Nothing)
+            End If
+        Catch
+        End Try
+
+    End Sub
+    Private Sub OnGridRowFocused(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComputeRowValues(GetGridView39())
+    End Sub
+    Private Sub OnFirstGridRowFocused(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ComputeRowValues(GetGridView45())
+    End Sub
+    ''' <summary>
+    ''' Copies the focused row's amount and the "agjt" factor of the given grid into the focused
+    ''' item row. It is subject to the same positive key check as ApplyFocusedValue.
+    ''' </summary>
+    Private Sub ComputeRowValues(ByVal gridView As DevExpress.XtraGrid.Views.Grid.GridView)
+        Try
+            If HasPositiveSelection() Then
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142796345)), TranslationModule.Translate("1969"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
+            End If
+            Dim factorColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123361))
+            Dim resultColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().GetItemGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim amount As Decimal = Math.Round(gridView.GetRowCellValue(gridView.FocusedRowHandle, CallerVerifier.GetString2(-1144795576)), FormLauncher.RoundingDigits)
+            ' The factor is parsed to 8 decimals, like the rate, rather than to RoundingDigits.
+            Dim factor As Decimal = AppHelper.ParseRoundedDecimal(gridView.GetRowCellValue(gridView.FocusedRowHandle, "agjt"), 8)
+
+            ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, resultColumn, amount)
+            ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(ServiceRegistry.GetSlot08().GetItemGridView().FocusedRowHandle, factorColumn, factor)
+
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The marker is compared against translated text, so highlighting follows the current UI
+    ''' language.
+    ''' </summary>
+    Private Sub OnRowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+        Try
+            If e.Column.FieldName = CallerVerifier.GetString2(-1144211503) Then
+                Dim view As DevExpress.XtraGrid.Views.Grid.GridView = sender
+                Dim displayText As String = view.GetRowCellDisplayText(e.RowHandle, view.Columns(CallerVerifier.GetString2(-1144211503)))
+                If displayText.Contains(TranslationModule.Translate("1964")) Then
+                    e.Appearance.BackColor = Color.DeepSkyBlue
+                    e.Appearance.BackColor2 = Color.LightCyan
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+End Class

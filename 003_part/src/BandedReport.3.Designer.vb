@@ -1,0 +1,4 @@
+Partial Public NotInheritable Class BandedReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,60 @@
+Partial NotInheritable Class BarGridForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents _bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents _buttonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _buttonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _checkItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _checkItem2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _staticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents _bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents _dockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _dockControl2 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _dockControl3 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _dockControl4 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _checkItem3 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents _buttonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _gridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _buttonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _checkItem4 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _buttonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _editItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents _comboBoxRepository As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents _buttonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _subItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _checkItem5 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _subItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _buttonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _buttonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _checkItem6 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _checkItem7 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _checkItem8 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _contextMenu As ContextMenuStrip
+    Friend WithEvents _menuItem1 As ToolStripMenuItem
+    Friend WithEvents _menuItem2 As ToolStripMenuItem
+    Friend WithEvents _menuItem3 As ToolStripMenuItem
+    Friend WithEvents _subItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _buttonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _buttonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _buttonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _buttonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _separator1 As ToolStripSeparator
+    Friend WithEvents _menuItem4 As ToolStripMenuItem
+    Friend WithEvents _menuItem5 As ToolStripMenuItem
+    Friend WithEvents _menuItem6 As ToolStripMenuItem
+    Friend WithEvents _menuItem7 As ToolStripMenuItem
+    Friend WithEvents _menuItem8 As ToolStripMenuItem
+    Friend WithEvents _menuItem9 As ToolStripMenuItem
+    Friend WithEvents _menuItem10 As ToolStripMenuItem
+    Friend WithEvents _menuItem11 As ToolStripMenuItem
+    Friend WithEvents _menuItem12 As ToolStripMenuItem
+    Friend WithEvents _menuItem13 As ToolStripMenuItem
+    Friend WithEvents _menuItem14 As ToolStripMenuItem
+    Friend WithEvents _separator2 As ToolStripSeparator
+    Friend WithEvents _menuItem15 As ToolStripMenuItem
+    Friend WithEvents _menuItem16 As ToolStripMenuItem
+
+End Class

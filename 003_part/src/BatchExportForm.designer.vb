@@ -1,0 +1,74 @@
+Partial Class BatchExportForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents MainTabs As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents FirstTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SecondTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ImportProgress As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents ThirdTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ResultGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents RecordsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridContextMenu As ContextMenuStrip
+    Friend WithEvents GridCopyItem As ToolStripMenuItem
+    Friend WithEvents GridExportItem As ToolStripMenuItem
+    Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SourceLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SourceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SourceRefreshButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TargetButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ValidateButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TargetLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TargetLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ModeLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ModeLabel As DevExpress.XtraEditors.LabelControl
+    Friend Shadows WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PeriodLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents PeriodLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents EncodingLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AdvancedGroup As DevExpress.XtraEditors.GroupControl
+    Friend Shadows WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OptionsLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DelimiterLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents HeaderGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents HeaderLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PreviewButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PathTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents HasHeaderCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NameTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DetailsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents BackButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents StatusLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FourthSecondButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ScheduleGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StartButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ScheduleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ScheduleLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents StopButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LogGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LogTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ClearLogButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LogLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LogCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LimitsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents EnabledCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LimitLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LimitTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ThresholdGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents AutoSaveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ResumeButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ExtraSecondButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ThresholdLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ThresholdLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DiscardButton As DevExpress.XtraEditors.SimpleButton
+End Class

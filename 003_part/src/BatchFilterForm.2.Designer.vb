@@ -1,0 +1,4 @@
+Partial Public NotInheritable Class BatchFilterForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,67 @@
+Partial Public NotInheritable Class DataBrowserForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _tabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _memoEdit3 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _memoEdit4 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _simpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _labelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _simpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _labelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _simpleButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _labelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _thirdBarButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _groupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _simpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _labelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _textEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _textEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _textEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _dateEdit3 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _labelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _simpleButton7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _comboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _firstLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _labelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _memoEdit5 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _secondLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _checkEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _checkEdit5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _labelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _thirdLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _checkEdit6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _textEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _memoEdit6 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _tabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _simpleButton8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _firstSearchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _firstGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _simpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _labelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _labelControl29 As DevExpress.XtraEditors.LabelControl
+
+End Class

@@ -1,0 +1,55 @@
+Partial Public NotInheritable Class DataEntryForm2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents reportButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents toolsMenuItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents keywordTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents keywordLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents balanceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents balanceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents countryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents unitLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents unitLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents importButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents limitTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents optionCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents applyButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents optionCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents viewMenuItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents showButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents documentButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents aliasTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents aliasLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sourceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents sourceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents detailButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents noteTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents noteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents settingsButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents recordButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pauseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents recordButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents recordButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents recordButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents loadButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents trayOpenMenuItem As ToolStripMenuItem
+    Friend WithEvents recordButton7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents extraLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents extraTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents filterMenuItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents filterAllButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents filterNoneButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents filterInvertButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents searchButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents searchResultLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents regionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents regionButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents regionButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents regionGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents zoneButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents zoneLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents zoneLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents sectorButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents sectorLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents categoryLookUp As DevExpress.XtraEditors.LookUpEdit
+End Class

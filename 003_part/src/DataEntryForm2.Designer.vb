@@ -1,0 +1,62 @@
+Partial Class DataEntryForm2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents _mainBar As DevExpress.XtraBars.Bar
+    Friend WithEvents _saveButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _printButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _exportButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _refreshButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _filterBar As DevExpress.XtraBars.Bar
+    Friend WithEvents _clearFilterButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _applyFilterButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _activeCheckRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _bottomDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _rightDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _statusItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents _selectionCheckRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents _recordCountItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents _userItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents _dateItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents _newRecordButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _deleteButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _copyButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _searchTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _searchLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _codeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _codeLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _nameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpBox As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _categoryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _browseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _pathTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _pathLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _openButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _descriptionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _ownerLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _noteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _mainTabs As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents _generalTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _detailsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _notesMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents TextBox6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _referenceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _quantityTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _quantityLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _priceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _priceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _totalTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _totalLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _taxTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _taxLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _currencyLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _currencyTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _rateLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _calculateButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _resetButton As DevExpress.XtraEditors.SimpleButton
+
+End Class

@@ -1,0 +1,55 @@
+Partial NotInheritable Class DataEntryForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GetActionButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetBarButton1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetCaptionLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetCaptionLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetMemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetBarSubMenu1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetContextMenu1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents GetMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetActionButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetValidationProvider1 As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
+    Friend WithEvents GetBarButton5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarSubMenu2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetBarButton6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetLookUpField1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetActionButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetCaptionLabel3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetBarButton8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetLookUpField2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetActionButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetCaptionLabel4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetBarSubMenu3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetBarButton9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarSubMenu4 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetCaptionLabel5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLookUpField3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTextField1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCaptionLabel6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetBarButton10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetImageBox1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents GetActionButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextField2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCaptionLabel7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLookUpField4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetActionButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetCaptionLabel8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetActionButton7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetCheckField1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckField2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetTextField3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCaptionLabel9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextField4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCaptionLabel10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextField5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCaptionLabel11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextField6 As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,59 @@
+Partial Class DataEntryForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents label35 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents group3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents label36 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label37 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents checkEdit3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents textEdit22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label38 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label39 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents checkEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents barSub5 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barButton24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents label40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents checkEdit5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents barSub6 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barButton25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lookUp13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents button23 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents label41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents checkEdit6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents textEdit24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label42 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit25 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents button24 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents checkEdit7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents label44 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents gridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents button25 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents barButton26 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barCheck1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barSub7 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barButton27 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents checkEdit8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents checkEdit9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents checkEdit10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents tabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents lookUp14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents button26 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents label45 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lookUp15 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents button27 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents label46 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lookUp16 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents button28 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents label47 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label48 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label49 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit27 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lookUp17 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents button29 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents label50 As DevExpress.XtraEditors.LabelControl
+
+End Class

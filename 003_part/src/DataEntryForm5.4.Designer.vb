@@ -1,0 +1,56 @@
+Partial Public NotInheritable Class DataEntryForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents lookUp18 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents button30 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents label51 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents checkEdit11 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents checkEdit12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents checkEdit13 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents label52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit28 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit29 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents textEdit30 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label54 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit31 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit32 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label56 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit33 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label57 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit34 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label58 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit35 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label59 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picture3 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents button31 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents textEdit36 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label60 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit37 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label61 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label62 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit38 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label63 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit39 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label64 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents textEdit40 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents textEdit41 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label65 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents checkEdit14 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dateEdit2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents label66 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents barSub8 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barButton28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton29 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton30 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton31 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton33 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton34 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton35 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents textEdit42 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label67 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lookUp19 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents label68 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,57 @@
+Partial NotInheritable Class DataEntryForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _label68 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp20 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _label69 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button32 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl22 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl46 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTim22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnOnSrCt22 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CbThangSrCt22 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl48 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl23 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtDgGiac54 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl50 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarButtonItem23 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LabelControl52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVoucher As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl51 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl24 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtTimNcc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTimKhach As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarButtonItem24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFindNcc22 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtNoiDung11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl62 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl63 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit14 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PictureEdit13 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl66 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit49 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _button35 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _barButton38 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LookCOAKhac1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button36 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label80 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button37 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label81 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button38 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _searchLookUp2 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _gridView4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _button39 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarButtonItem27 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _lookUp23 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button40 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label82 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp24 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button41 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _barButton40 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _barButton41 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _button42 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BarButtonItem30 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,53 @@
+Partial NotInheritable Class DataEntryForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SourceLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NameBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NameLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CodeBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CodeLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PrintButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExportButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AmountBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AmountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DateLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NoteBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RemarkBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RemarkLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FilterLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FilterLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ConfirmButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ConfirmLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents OwnerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BrowseLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RegionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TotalBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Picture1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents AddButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FileDialog As OpenFileDialog
+    Friend WithEvents MainTabs As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents HistoryTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ButtonPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DeleteButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EditButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ItemsGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents ItemsView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents SummaryTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SummaryGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents FooterPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ExitButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SummaryGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents SummaryView As DevExpress.XtraGrid.Views.Grid.GridView
+End Class

@@ -1,0 +1,4 @@
+Partial Class DesignedReport4
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class DesignedReport5
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,157 @@
+Imports AlnoLin
+Imports DevExpress.Spreadsheet
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraLayout.Utils
+Imports ZXing
+Imports ZXing.Aztec
+Imports ZXing.Common
+Imports ZXing.QrCode
+Imports ZXing.QrCode.Internal
+Imports DevExpress.XtraBars
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public NotInheritable Class EntryEditForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Форма заменяет метод Dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Managed parts are released only on an explicit Dispose. On the finalizer path (disposing
+        ' False) they may already be collected, so they are left alone. _components may also be
+        ' Nothing if no designer component needed a container.
+        If disposing AndAlso _components IsNot Nothing Then
+            _components.Dispose()
+        End If
+        ' The base call runs on both paths, so the form's own handle and child controls are
+        ' released even when _components is Nothing.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Является обязательной для конструктора форм Windows Forms
+
+    ''' <summary>
+    ''' WithEvents lets Handles clauses bind to these fields. Assigning a new control to one moves
+    ''' its handlers to that control and detaches them from the old one.
+    ''' </summary>
+    Friend WithEvents _filterGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _articleLookup As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _customerGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _customerLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents _mainBar As DevExpress.XtraBars.Bar
+    Friend WithEvents _statusBar As DevExpress.XtraBars.Bar
+    Friend WithEvents _saveItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _bottomDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _rightDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents _pageLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _itemLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _itemLookup As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _itemGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _propertyLookup As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _propertyGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _qualityLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _qualityLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _ownerLookup As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _ownerGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _ownerLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _ownerButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _measureLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _measureLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _enterButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _printLabelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _loadDetailsButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _detailsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _detailsLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _weightLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _weightEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _codeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _notesEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _countryLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _placeUnitLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _placeUnitLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _typeLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _unitLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _unitLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _startTimeEdit As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents _startDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _endTimeEdit As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents _endDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _activeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _startLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _endLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _detailTabs As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents _generalTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _okButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _applyButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _closeButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _helpButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _exportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _menuItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _mainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _mainGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _filterItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents _amountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _timeEdit As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents _dateEdit As DevExpress.XtraEditors.DateEdit
+
+    Private _recordId As Integer = 0
+    Private _pageIndex As Integer
+    Private _keepOpen As Boolean = False
+    Private _pageTitle As String
+    Private _isDirty As Boolean
+    Private _isLoading As Boolean
+    Private _isLocked As Boolean
+    Private _isExpanded As Boolean
+    Private _hasChanges As Boolean
+    Private _isValid As Boolean
+    Private _codeRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Private _nameRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Private _notesRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Private _amountRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Private _filterCode As String
+    ''' <summary>
+    ''' Field initializers run before the constructor body. These editors therefore already exist
+    ''' while InitializeComponent runs.
+    ''' </summary>
+    Private _lookUpEditor As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Private _searchLookUpEditor As New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Private _currentRecord As New ProcessingState.ColumnLists
+    Private _columnNames As New List(Of String)
+    Private _hiddenColumns As New List(Of String)
+    Private _errorMessages As New List(Of String)
+    Private _lastCode As String
+    Private _currentCode As String
+    Private _queryFilter As String
+    Private _querySuffix As String
+    Private _cellValues As New List(Of String)
+    Private _cellKeys As New List(Of String)
+    Private _history As New List(Of String)
+    Private _total As Decimal
+    Private _balance As Decimal
+    Private _isConfirmed As Boolean = False
+    Private _resultRows As New List(Of String)
+    Private _selectedRow As DataRow
+
+    ''' <summary>
+    ''' Set from the caller's mode argument, 0 when the caller omits it.
+    ''' </summary>
+    Private _mode As Integer
+
+    ''' <summary>
+    ''' Both arguments are optional, so New() gives keepOpen False and mode 0.
+    ''' </summary>
+    Public Sub New(Optional ByVal keepOpen As Boolean = False, Optional ByVal mode As Integer = 0)
+        ' Этот вызов является обязательным для конструктора форм Windows Form.
+        InitializeComponent()
+        ' Добавьте все инициализирующие действия после вызова InitializeComponent().
+        _mode = mode
+        _keepOpen = keepOpen
+    End Sub
+
+End Class

@@ -1,0 +1,384 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Mask
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraSplashScreen
+
+Partial Public NotInheritable Class EntryEditorForm2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents headerLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents infoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents customerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents activeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents saveItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents newItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents refreshItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents totalLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents categoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents menuItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents printItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents enabledCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents noteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents regionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents okButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cancelButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents exportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents importItem As DevExpress.XtraBars.BarButtonItem
+
+    Private Overloads Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            ' Bounds are saved first, so a failure in the lookup refresh below cannot skip it.
+            FormLauncher.SaveFormBounds(Me)
+            If SearchLookUp1 IsNot Nothing Then
+                GridHelper.RefreshSearchLookUpValue(SearchLookUp1)
+                If Flag7 Then
+                    ' Ids of zero or below are never selected.
+                    If _currentId > 0 Then
+                        SearchLookUp1.EditValue = _currentId
+                    End If
+                End If
+            End If
+            If RepositorySearchLookUp1 IsNot Nothing Then
+                GridHelper.InitSearchLookUpRepository(RepositorySearchLookUp1)
+            End If
+            ' Undoes the SetSlot04(Me) call made in LoadForm.
+            ServiceRegistry.SetSlot04(Nothing)
+        Catch
+        End Try
+    End Sub
+
+    Private Function HasUnsavedChanges() As Boolean
+        ' If any check below throws, the empty Catch lets the function end with its default value,
+        ' False, so the form closes without a prompt.
+        Try
+            If _isDirty Then
+                Return True
+            End If
+            Dim j As Integer
+            Dim i As Integer
+            Dim rowCount As Integer = GetMainGridView().DataRowCount
+            For i = 0 To rowCount - 1
+                ' Every visited row is stored in _currentRow, so after this method runs it holds
+                ' the last row checked, not the focused one.
+                _currentRow = CType(GetMainGridView(), ColumnView).GetDataRow(i)
+                ' Any state other than Unchanged, such as Added or Modified, counts as a pending
+                ' change.
+                If _currentRow.RowState <> DataRowState.Unchanged Then
+                    Return True
+                End If
+            Next
+            ' A non-empty StringList6 counts as a pending change even when every main-grid row is
+            ' Unchanged.
+            If StringList6.Count > 0 Then
+                Return True
+            End If
+            rowCount = CType(GetDetailGridView(), ColumnView).DataRowCount
+            For j = 0 To rowCount - 1
+                _currentRow = CType(GetDetailGridView(), ColumnView).GetDataRow(j)
+                If _currentRow.RowState <> DataRowState.Unchanged Then
+                    Return True
+                End If
+            Next
+            If StringList13.Count > 0 Then
+                Return True
+            End If
+            Return False
+        Catch
+        End Try
+    End Function
+
+    Private Overloads Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            ' Flag8 is set when the access check in LoadForm fails and Flag3 when the schema has
+            ' no columns. Both close the form before anything could be edited, so the
+            ' unsaved-changes prompt is skipped.
+            If Flag8 Then Return
+            If Flag3 Then Return
+            If HasUnsavedChanges() Then
+                ' Button2 is the default, so pressing Enter answers No and closes without saving.
+                ' Yes saves and closes, and Cancel keeps the form open.
+                Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                If result = vbYes Then
+                    ' A failed validation cancels the close so the inputs can be corrected.
+                    ' SaveChanges runs only after validation passes.
+                    If Not ValidateInputs() Then
+                        e.Cancel = True
+                        Return
+                    End If
+                    SaveChanges(Nothing, Nothing)
+                ElseIf result = vbCancel Then
+                    e.Cancel = True
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub UpdateControlVisibility()
+        Try
+            If Not MainMenuHelper.IsFeatureAllowed(211, CallerVerifier.GetString2(-1144247508)) Then
+                GetLabel8().Visible = False
+                GetText6().Visible = False
+                GetGroup1().Visible = False
+                GetFeatureGroup().Visible = False
+            End If
+            ' VB's And evaluates both sides. The buttons stay visible only when ActiveFilterCount
+            ' is exactly 1 and DataAccess.IsDirty is True.
+            If Not (FormLauncher.ActiveFilterCount = 1 And DataAccess.IsDirty) Then
+                okButton.Visible = False
+                cancelButton2.Visible = False
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub ApplyEditState(ByVal isEditable As Boolean)
+        Try
+            ' Returns before any field is touched when MainMenuHelper is not configured.
+            If Not MainMenuHelper.IsConfigured Then Return
+            ' Each call gets the form-wide edit flag, the feature flag for that field, and the
+            ' negated GetCheckBox1 state. Fields that share a feature flag are locked and unlocked
+            ' together.
+            AppHelper.ApplyPasswordPolicy(GetTextEdit23(), isEditable, MainMenuHelper.FeatureOneEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetTextEdit27(), isEditable, MainMenuHelper.FeatureTwoEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetText07(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetComboBox01(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFilterComboBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit2(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetText5(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetSearchBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetTextBox1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            ' With a trial license and GetCheckBox1 unchecked, both controls are shown whatever
+            ' the feature flags say. Otherwise each is hidden when its feature is enabled.
+            If MainMenuHelper.IsTrialLicense And Not GetCheckBox1().Checked Then
+                GetGroup2().Visible = True
+                GetButton4().Visible = True
+            Else
+                GetGroup2().Visible = Not MainMenuHelper.FeatureThreeEnabled
+                GetButton4().Visible = Not MainMenuHelper.FeatureSevenEnabled
+            End If
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit3(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit4(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit5(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetText04(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetTextEdit45(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit6(), isEditable, MainMenuHelper.FeatureFiveEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetTextEdit51(), isEditable, MainMenuHelper.FeatureSixEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit7(), isEditable, MainMenuHelper.FeatureSevenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetTextEdit54(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit8(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetText3(), isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetText2(), isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFilterBox(), isEditable, MainMenuHelper.FeatureElevenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(GetFieldEdit9(), isEditable, MainMenuHelper.FeatureTwelveEnabled, Not GetCheckBox1().Checked)
+        Catch ex As Exception
+            ' An exception leaves the fields already processed in their new state and the rest
+            ' unchanged.
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142105543) & ex.Message.ToString(), 10000)
+        End Try
+    End Sub
+
+    Private Sub LoadForm(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Try
+            Try
+                ' Feature 1 is checked before any schema or layout work. Flag8 is set before Close
+                ' so OnFormClosing skips the unsaved-changes prompt.
+                If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144247508)) Then
+                    SplashScreenManager.CloseForm(False)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 1 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Flag8 = True
+                    Close()
+                    ' Close does not stop this method, so Return is needed to skip the rest of the
+                    ' load.
+                    Return
+                End If
+                ' When this check fails, GetCommandButton20 is always hidden. Only a new record
+                ' also closes the form, and an existing record stays open read-only for this
+                ' command.
+                If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144247524)) Then
+                    GetCommandButton20().Visibility = BarItemVisibility.Never
+                    If _isNewRecord Then
+                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 1 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Flag8 = True
+                        Close()
+                        Return
+                    End If
+                End If
+                BaseCaption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130))
+                UpdateControlVisibility()
+                Cursor = Cursors.WaitCursor
+                Record1 = DataAccess2.GetTableSchema(Text1)
+                If Record1.Columns Is Nothing Then
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ' Flag3 stops OnFormClosing from prompting on a form that never loaded its
+                    ' schema.
+                    Flag3 = True
+                    Close()
+                    Return
+                End If
+                Text3 = CallerVerifier.GetString2(-1144101327)
+                ' ControlList1 sets the sizes of StringList2, StringList1 and StringList3 further
+                ' down, so it must be built first.
+                ControlList1 = GridHelper.CollectFormControls(Me, Record1)
+                ServiceRegistry.SetSlot04(Me)
+                FormLauncher.RestoreFormBounds(Me, 990, 515)
+                GetButton4().Enabled = FormLauncher.IsDirty
+
+                Record2 = DataAccess2.GetTableSchema(Text7)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117404), CallerVerifier.GetString2(-1144118336), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144181384), CallerVerifier.GetString2(-1144234784), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117398), CallerVerifier.GetString2(-1144817395), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117424), CallerVerifier.GetString2(-1144328533), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117386), CallerVerifier.GetString2(-1144672855), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117435), CallerVerifier.GetString2(-1144181396), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144098548), CallerVerifier.GetString2(-1142105589), Record2)
+
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144390225), CallerVerifier.GetString2(-1144907162), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144390300), CallerVerifier.GetString2(-1142105118), Record2)
+
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144118496), CallerVerifier.GetString2(-1142105149), Record2)
+
+
+                StringList9.Clear()
+                StringList9.Add(CallerVerifier.GetString2(-1144216835))
+                ' These lists hold one blank entry per Record2 column and must be rebuilt whenever
+                ' Record2 changes.
+                StringList4 = DataAccess.CreateBlankStrings(Record2.Columns.Count)
+                StringList5 = DataAccess.CreateBlankStrings(Record2.Columns.Count)
+
+                Record3 = DataAccess2.GetTableSchema(Text13)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144484059), CallerVerifier.GetString2(-1144228702), Record3)
+                StringList15.Clear()
+                StringList15.Add(CallerVerifier.GetString2(-1144216835))
+                ' These lists hold one blank entry per Record3 column, matching the Record2 lists
+                ' above.
+                countA = DataAccess.CreateBlankStrings(Record3.Columns.Count)
+                StringList12 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
+
+
+                If Flag2 Then
+                    ' With Flag2 set, the form is placed 30 pixels right of and below ParentForm.
+                    Left = ParentForm.Left + 30
+                    Top = ParentForm.Top + 30
+                End If
+
+                ' A stored setting takes priority over ProfileName. If both are empty, the
+                ' designer mask is kept. The mask is a fixed prefix followed by the chosen value.
+                If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty) <> String.Empty Then
+                    GetText4().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
+                    GetText4().Properties.Mask.MaskType = MaskType.Simple
+                Else
+                    If MainMenuHelper.ProfileName.Length > 0 Then
+                        GetText4().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
+                        GetText4().Properties.Mask.MaskType = MaskType.Simple
+                    End If
+                End If
+
+                ' This follows the same rule as the mask above, falling back to ApplicationPath.
+                If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty) <> String.Empty Then
+                    GetText06().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
+                    GetText06().Properties.Mask.MaskType = MaskType.Simple
+                Else
+                    If MainMenuHelper.ApplicationPath.Length > 0 Then
+                        GetText06().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
+                        GetText06().Properties.Mask.MaskType = MaskType.Simple
+                    End If
+                End If
+
+
+                If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142105172), False) = 1 Then hasEditMask = True
+
+                GetSortLabel().Text = FormLauncher.ContactEmail
+                ' An empty contact or customer value hides its paired control, so only the fields
+                ' that are filled in are shown.
+                If GetSortLabel().Text.Length = 0 Then
+                    GetSortLookup().Visible = False
+                End If
+
+                GetViewLabel().Text = FormLauncher.ContactPhone
+                If GetViewLabel().Text.Length = 0 Then
+                    GetSortBox().Visible = False
+                End If
+
+                GetPageLabel().Text = FormLauncher.AddressLine
+                If GetPageLabel().Text.Length = 0 Then
+                    GetPageBox().Visible = False
+                End If
+
+                GetBarButton01().Caption = FormLauncher.CustomerCode
+                If GetBarButton01().Caption.Length = 0 Then
+                    GetBarButton01().Visibility = BarItemVisibility.Never
+                End If
+
+                GetBarButton05().Caption = FormLauncher.CustomerName
+                If GetBarButton05().Caption.Length = 0 Then
+                    GetBarButton05().Visibility = BarItemVisibility.Never
+                End If
+
+                ApplyFieldTags()
+                ClearInputs()
+                UpdateVisibility()
+                LoadDefaults()
+
+                StringList2 = DataAccess.CreateBlankStrings(ControlList1.Count)
+                StringList1 = DataAccess.CreateBlankStrings(ControlList1.Count)
+                StringList3 = DataAccess.CreateBlankStrings(ControlList1.Count)
+
+                ' Text4 depends on Record1's columns, so it must follow the schema load.
+                Text4 = SqlClauseBuilder.BuildArrayValueList(Text1, Record1.Columns, True)
+
+                GetBarCheck01().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144247033), True))
+
+                ' Both conditions are evaluated, and the submenu is shown only with a positive
+                ' PageSize and DataAccess.IsDirty True.
+                If FormLauncher.PageSize > 0 And DataAccess.IsDirty Then
+                    GetSubMenu1().Visibility = BarItemVisibility.Always
+                End If
+
+
+                ' The filter lists are reset only for a new record, while an existing record is
+                ' loaded by its id.
+                If _isNewRecord Then
+                    Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142996837))
+                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    ResetFilterLists()
+                Else
+                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    ShowRecord(_currentId)
+                End If
+                LockReadOnlyControls()
+
+            Catch ex As Exception
+                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142105207) & ex.Message.ToString(), 10000)
+            End Try
+        Finally
+            ' This Finally block runs even after the early Close and Return calls above and after
+            ' a caught exception. Edit state, translation and the cursor reset therefore always
+            ' happen, and the cursor never stays on the WaitCursor set below.
+            ApplyEditState(MainMenuHelper.IsConfigured)
+            CType(GetViewMenu(), BarLinkContainerItem).ClearLinks()
+            TranslationModule.TranslateForm(Me, GetMainBarManager(), Nothing)
+            Cursor = Cursors.Arrow
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Both lists end with exactly one entry: the id as text when it is above zero (42 gives "42"),
+    ''' or else a fixed placeholder string.
+    ''' </summary>
+    Private Sub ResetFilterLists()
+        StringList10.Clear()
+        StringList16.Clear()
+        If _currentId > 0 Then
+            StringList10.Add(CStr(_currentId))
+            StringList16.Add(CStr(_currentId))
+        Else
+            StringList10.Add(CallerVerifier.GetString2(-1144246573))
+            StringList16.Add(CallerVerifier.GetString2(-1144246573))
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+Partial Public NotInheritable Class EntryEditorForm2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ComboBox2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Button33 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit40 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit41 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ToolbarButton30 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton31 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button34 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Button35 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LookUpEdit12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Label54 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit42 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label56 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpEdit13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Label57 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckEdit3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ToolbarSubItem7 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarButton32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton33 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton34 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton35 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton36 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton37 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton38 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarSubItem8 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarSubItem9 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarButton39 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton40 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton41 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton42 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton43 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton44 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarSubItem10 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarButton45 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton46 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton47 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton48 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton49 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton50 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton51 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton52 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton53 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button36 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ToolbarButton54 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button37 As DevExpress.XtraEditors.SimpleButton
+End Class

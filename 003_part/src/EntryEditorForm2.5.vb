@@ -1,0 +1,283 @@
+Imports DevExpress.XtraEditors
+
+Partial Public NotInheritable Class EntryEditorForm2
+    Inherits XtraForm
+
+    ''' <summary>
+    ''' Resets every field to its blank state. Most fields become empty text or DBNull, but a few
+    ''' get fixed values instead, as noted below.
+    ''' </summary>
+    Private Sub ClearInputs()
+        Try
+            GetTextEdit32().Text = String.Empty
+            GetText4().Text = String.Empty
+            ' This field is not blanked. It is set to the current connection label.
+            GetText06().Text = FormLauncher.ConnectionLabel
+            CType(GetDate1(), TextEdit).Text = String.Empty
+            GetTextEdit23().Text = String.Empty
+            GetTextEdit27().Text = String.Empty
+            GetText5().Text = String.Empty
+            GetPaymentDayText().Text = String.Empty
+            GetManagerText().Text = String.Empty
+            GetFilterComboBox().EditValue = String.Empty
+            GetNoteText().Text = String.Empty
+            GetSlipNumberText().Text = String.Empty
+            GetDescriptionText().Text = String.Empty
+            GetTextEdit45().Text = String.Empty
+            GetTextEdit51().Text = String.Empty
+            GetTextEdit54().Text = String.Empty
+            GetText3().Text = String.Empty
+            GetTaxNumberText().Text = String.Empty
+            GetText2().Text = String.Empty
+            CType(GetEmailEdit(), TextEdit).Text = String.Empty
+            GetFilterBox().Text = String.Empty
+            GetCustomerLookUp().Text = String.Empty
+            GetNameText().Text = String.Empty
+            ' Lookups take DBNull.Value rather than an empty string, so they show no selection.
+            GetLookUp1().EditValue = DBNull.Value
+            GetLookUpEdit29().EditValue = DBNull.Value
+            GetLookUp12().EditValue = DBNull.Value
+            GetLookUp22().EditValue = DBNull.Value
+            GetLookUp4().EditValue = DBNull.Value
+            GetLookUp5().EditValue = DBNull.Value
+            GetLookUp3().EditValue = DBNull.Value
+            GetLookUp6().EditValue = DBNull.Value
+            GetComboBox4().EditValue = DBNull.Value
+            GetLookUp7().EditValue = DBNull.Value
+            GetStatusLookup().EditValue = DBNull.Value
+            GetAmountBox1().EditValue = DBNull.Value
+            GetComboBox2().EditValue = DBNull.Value
+            GetAmountBox2().EditValue = DBNull.Value
+            GetCategoryLookup().EditValue = DBNull.Value
+            ' Numeric editors are reset to 0.0 rather than to empty or DBNull.
+            GetText6().EditValue = 0.0
+            GetTextBox5().Text = String.Empty
+            GetOptionCheck().Checked = False
+            ' Some check boxes default to checked: this one and those at Check01, CheckBox1 and
+            ' EnabledCheck.
+            GetCheckBox2().Checked = True
+            GetActiveCheck().Checked = False
+            GetComboBox6().EditValue = DBNull.Value
+            GetTypeLookUp().EditValue = DBNull.Value
+            GetSortLookup().EditValue = DBNull.Value
+            GetSortBox().Text = String.Empty
+            GetPageBox().EditValue = 0.0
+            GetTotalEdit().EditValue = 0.0
+            GetCheck01().Checked = True
+            GetCreditText().Text = String.Empty
+            GetText04().Text = String.Empty
+            GetNumberText().Text = String.Empty
+            GetTextBox32().EditValue = 0.0
+            GetCheck02().Checked = False
+            GetCheckBox1().Checked = True
+            GetEnabledCheck().Checked = True
+            GetTextBox2().Text = String.Empty
+            GetTextBox10().Text = String.Empty
+            ' LookUp2 takes 0, not DBNull. LoadDefaults sets the same value for a new record.
+            GetLookUp2().EditValue = 0
+            GetTextBox6().Text = String.Empty
+            GetTextBox9().Text = String.Empty
+            GetTextBox8().Text = String.Empty
+            GetTextBox7().Text = String.Empty
+            GetVatLookUp().EditValue = DBNull.Value
+            GetRegionLookUp().EditValue = DBNull.Value
+            ' This is cleared only after all the field resets, so the card starts out unmodified.
+            _isDirty = False
+            ' Both grids are detached before RefreshData(False) runs. If any earlier line throws,
+            ' the error is ignored and this point is never reached.
+            GetMainGrid().DataSource = Nothing
+            GetDetailGrid().DataSource = Nothing
+            RefreshData(False)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Applies only to a new record. An existing record keeps the values it was loaded with.
+    ''' </summary>
+    Private Sub LoadDefaults()
+        Try
+            If _isNewRecord Then
+                ' The date editor is set through its TextEdit text, in the same way ClearInputs
+                ' blanks it.
+                CType(GetDate1(), TextEdit).Text = AppHelper.GetTodayShortDate()
+                GetLookUp7().EditValue = 1
+                GetStatusLookup().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
+                GetLookUp2().EditValue = 0
+                ' The region comes from Number3, which must already be set before this runs.
+                GetRegionLookUp().EditValue = Number3
+                ' The setting lookup falls back to an empty string when the key is missing, and
+                ' that value is passed on as the lookup value.
+                GridHelper.SetLookUpEditValue(GetComboBox6(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
+                GridHelper.SetLookUpEditValue(GetTypeLookUp(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390300), String.Empty)), False)
+                ' Bar captions are updated only after all the defaults are in place.
+                UpdateBarCaptions()
+            End If
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142120009) & ex.Message.ToString, 10000)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each lookup first stores its query in Tag, then BindLookUpFromFile reads it back from Tag.
+    ''' Because of this, the Tag assignment must stay before the bind call for each control.
+    ''' </summary>
+    Private Sub ApplyFieldTags()
+        Try
+            GetLookUpEdit29().Tag = CallerVerifier.GetString2(-1144910145) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144910256), String.Empty, False) & CallerVerifier.GetString2(-1144910297)
+            GridHelper.BindLookUpFromFile(GetLookUpEdit29(), CStr(GetLookUpEdit29().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118279), String.Empty, False, 12)
+            GetLookUp22().Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
+            GridHelper.BindLookUpFromFile(GetLookUp22(), CStr(GetLookUp22().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
+            GetLookUp1().Tag = CallerVerifier.GetString2(-1142120051) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143647265), String.Empty, False) & CallerVerifier.GetString2(-1142120136)
+            GridHelper.BindLookUpFromFile(GetLookUp1(), CStr(GetLookUp1().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144329715), String.Empty, False, 12)
+            GetLookUp4().Tag = CallerVerifier.GetString2(-1142120169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664605), String.Empty, False) & CallerVerifier.GetString2(-1142119788)
+            GridHelper.BindLookUpFromFile(GetLookUp4(), CStr(GetLookUp4().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142119853), String.Empty, False, 12)
+            GetLookUp5().Tag = CallerVerifier.GetString2(-1143634818) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664209), String.Empty, False) & CallerVerifier.GetString2(-1143634941)
+            GridHelper.BindLookUpFromFile(GetLookUp5(), CStr(GetLookUp5().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144265982), String.Empty, False, 12)
+            GetLookUp3().Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
+            GridHelper.BindLookUpFromFile(GetLookUp3(), CStr(GetLookUp3().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
+            ' ComboBox4, AmountBox1, ComboBox2 and AmountBox2 share the same tag text and the same
+            ' bind arguments. A change to one of them must be made to all four.
+            GetComboBox4().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(GetComboBox4(), CStr(GetComboBox4().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            GetAmountBox1().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(GetAmountBox1(), CStr(GetAmountBox1().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            GetComboBox2().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(GetComboBox2(), CStr(GetComboBox2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            GetAmountBox2().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(GetAmountBox2(), CStr(GetAmountBox2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            GetLookUp6().Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(GetLookUp6(), CStr(GetLookUp6().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            ' These two tags interleave translated captions with fixed text, rather than using
+            ' FormatLabelText.
+            GetLookUp7().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144912319)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980679)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980684)) & CallerVerifier.GetString2(-1142980707) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980749)) & CallerVerifier.GetString2(-1142980794)
+            GridHelper.BindLookUpFromFile(GetLookUp7(), CStr(GetLookUp7().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            GetStatusLookup().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
+            GridHelper.BindLookUpFromFile(GetStatusLookup(), CStr(GetStatusLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            GetLookUp2().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635381)) & CallerVerifier.GetString2(-1143634960) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635071)) & CallerVerifier.GetString2(-1143635082) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635116)) & CallerVerifier.GetString2(-1144909988)
+            GridHelper.BindLookUpFromFile(GetLookUp2(), CStr(GetLookUp2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            GetSortLookup().Tag = CallerVerifier.GetString2(-1142119459) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895080), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+            GridHelper.BindLookUpFromFile(GetSortLookup(), CStr(GetSortLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+            GetLookUp12().Tag = CallerVerifier.GetString2(-1143635169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144441745), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
+            GridHelper.BindLookUpFromFile(GetLookUp12(), CStr(GetLookUp12().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
+            GetComboBox6().Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
+            GridHelper.BindLookUpFromFile(GetComboBox6(), CStr(GetComboBox6().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
+            GetTypeLookUp().Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
+            GridHelper.BindLookUpFromFile(GetTypeLookUp(), CStr(GetTypeLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
+            GetCustomerLookUp().Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(GetCustomerLookUp(), CStr(GetCustomerLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
+            ' VatLookUp and RegionLookUp use a fixed tag with no label formatting.
+            GetVatLookUp().Tag = CallerVerifier.GetString2(-1143365955)
+            GridHelper.BindLookUpFromFile(GetVatLookUp(), CStr(GetVatLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            GetRegionLookUp().Tag = CallerVerifier.GetString2(-1143634458)
+            GridHelper.BindLookUpFromFile(GetRegionLookUp(), CStr(GetRegionLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460322) & ex.Message.ToString, 10000)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Removes the current card. First comes a rights check, then a confirmation, then the
+    ''' statements run. Only after all of that do logging, refresh and close happen.
+    ''' </summary>
+    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            ' Without right 1, the user sees a stop message that includes the user name, and
+            ' nothing else runs.
+            If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144254003)) Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(1) & CallerVerifier.GetString2(-1144108132) & AppHelper.CurrentUserName, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Stop) : Exit Sub
+            ' The default button is the second one, so pressing Enter does not confirm. Only an
+            ' explicit Yes continues; No and Cancel both leave.
+            If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+            Dim KeyList As New List(Of String)
+            ' All three statements are built around _currentId and are run together as one list.
+            KeyList.Add(CallerVerifier.GetString2(-1142119608) & _currentId.ToString & CallerVerifier.GetString2(-1144253922))
+            KeyList.Add(CallerVerifier.GetString2(-1142119646) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+            KeyList.Add(CallerVerifier.GetString2(-1142119185) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+            ' If the run reports failure, the method exits here. No log is written and the card
+            ' stays open.
+            If DataAccess2.RunScriptsWithProgressAndSql(Me, KeyList, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) = False Then Exit Sub
+            ' The log entry uses code 3 and the text of TextEdit23.
+            MainMenuHelper.WriteLog(3, GetTextEdit23().Text)
+            ' The other window is refreshed only when it is registered.
+            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().OnRefreshItemClick(Nothing, Nothing)
+
+            ' These flags are set before Close, so the form's closing events see the card as
+            ' finished and unmodified.
+            Flag3 = True
+            _isDirty = False
+            Me.Close()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460569) & ex.Message.ToString, 10000)
+        End Try
+    End Sub
+
+    Private Sub OnCloseClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' If either the sync state is set or the transfer mode is 2, eleven editing buttons are
+    ''' disabled. Or evaluates both operands, so TransferMode is read even when the sync state is
+    ''' already true. Nothing here enables the buttons again.
+    ''' </summary>
+    Private Sub LockReadOnlyControls()
+        Try
+            If DataImportHelper.GetSyncState() Or WinScpTransfer.DefaultSettings.TransferMode = 2 Then
+                GetSimpleButton31().Enabled = False
+                GetSimpleButton34().Enabled = False
+                GetButton5().Enabled = False
+                GetButton32().Enabled = False
+                GetActionButton5().Enabled = False
+                GetButton2().Enabled = False
+                GetButton3().Enabled = False
+                GetButton42().Enabled = False
+                GetActionButton4().Enabled = False
+                GetExtraButton1().Enabled = False
+                GetExtraButton2().Enabled = False
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub InitializeLayout()
+    End Sub
+
+    ''' <summary>
+    ''' Appends statements to StringList8 without clearing it first, so the caller decides what the
+    ''' list holds beforehand. Unchanged rows of an existing record are skipped.
+    ''' </summary>
+    Private Sub BuildStatements()
+        Try
+            Dim m As Integer, j As Integer
+            ' Loops over data rows only, up to DataRowCount - 1.
+            For m = 0 To GetEntryView().DataRowCount - 1
+                _currentRow = GetEntryView().GetDataRow(m)
+                ' For a new record, every row is handled as added whatever its RowState is, so all
+                ' detail rows get written.
+                If _currentRow.RowState <> DataRowState.Unchanged Or _isNewRecord Then
+                    If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
+                        ' StringList7 and StringList4 are refilled for each row before a statement
+                        ' is built from them.
+                        GridHelper.GetRowValuesByFields(GetEntryView(), m, StringList7, StringList4)
+                        StringList8.Add(GridHelper.BuildUpdateScript(GetEntryView(), Text7, Text12, Record2, StringList7, StringList4, StringList9, StringList10, False))
+                    ElseIf _currentRow.RowState = DataRowState.Modified And _isNewRecord = False Then
+                        ' For a modified row, StringList5 is first filled from the reader using
+                        ' the key held in column Text12. The statement built next depends on that
+                        ' list. The key cell is converted with CInt, and if that throws, the whole
+                        ' loop ends. Any statements added up to that point stay in StringList8.
+                        DataAccess2.FillListFromReader(StringList5, Text8, StringList7, Text12, CInt(GetEntryView().GetRowCellValue(m, GetEntryView().Columns.ColumnByFieldName(Text12))), String.Empty, 10)
+                        GridHelper.GetRowValuesByFields(GetEntryView(), m, StringList7, StringList4)
+
+                        StringList8.Add(GridHelper.BuildInsertScript(GetEntryView(), Text7, Text12, CInt(GetEntryView().GetRowCellValue(m, GetEntryView().Columns.ColumnByFieldName(Text12))), Record2, StringList7, StringList5, StringList4, False))
+                    End If
+                End If
+            Next
+            ' One statement is added for each key in StringList6, built from Text7, Text12 and the
+            ' key. These always come after the row statements.
+            For j = 0 To StringList6.Count - 1
+                StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text7 & CallerVerifier.GetString2(-1144252861) & Text12 & CallerVerifier.GetString2(-1144252835) & StringList6(j))
+            Next
+        Catch
+        End Try
+    End Sub
+End Class

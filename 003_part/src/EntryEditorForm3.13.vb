@@ -1,0 +1,40 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+
+Partial Public NotInheritable Class EntryEditorForm3
+    Inherits XtraForm
+
+    ''' <summary>
+    ''' As an Async Sub event handler, it catches all errors itself because none can reach the
+    ''' caller.
+    ''' </summary>
+    Private Async Sub SaveAndReloadItem_ItemClick(sender As System.Object, e As ItemClickEventArgs)
+        Try
+            ' Stays disabled while the action runs; the Finally block re-enables it even after a
+            ' failure.
+            GetClearFilterItem().Enabled = False
+            If _allowEdit2 Then
+                If Await ValidateAsync() Then
+                    ' If a value is Nothing, SetValue throws, so later preferences stay unwritten
+                    ' and the report is skipped.
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431315), AppHelper.GetLookUpValueOrNull(GetTypeLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431312), AppHelper.GetSearchLookUpText(GetProductSearch()), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431333), AppHelper.GetLookUpValueOrNull(GetChannelLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431339), AppHelper.GetLookUpValueOrNull(GetRegionLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
+
+                    DataSetLoader.PrintReportAsync(Me, _recordId, _captionEdited, True, True, False)
+                    ExportSummaryGrid()
+                    LoadFormValues()
+                End If
+
+            Else
+                TrySaveAll()
+            End If
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
+        Finally
+            GetClearFilterItem().Enabled = True
+        End Try
+    End Sub
+
+End Class

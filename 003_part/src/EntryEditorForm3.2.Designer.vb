@@ -1,0 +1,46 @@
+Partial Public NotInheritable Class EntryEditorForm3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _lineUnitLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lineQuantityTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _linePriceLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _linePriceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineTotalTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineTaxTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineTaxLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lineDiscountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineDiscountLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lineWeightTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineVolumeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineReferenceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineStatusLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lineDueTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lineOwnerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lineExtraTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _footerTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerNoteTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerCodeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerAmountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerTaxTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerTotalTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerDiscountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerShippingTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerRateTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerQuantityTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerWeightTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerVolumeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerDueTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerExtraTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerRefTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerCurrencyTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerUnitTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerOwnerTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerStatusTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerTypeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _footerRegionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _footerRegionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _footerPeriodTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _headerGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _headerTextEdit As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,50 @@
+Partial Class EntryEditorForm3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _extraTextEditFourteen As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _extraLabelSeventeen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _extraSearchLookUpFour As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _extraGridViewFour As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _extraTextEditFifteen As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _extraLabelEighteen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _extraLabelNineteen As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _extraLabelTwenty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _isActiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _isDefaultCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _saveMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _cancelMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _printMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _exportMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _importMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _deleteMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _newMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _helpButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _statusBarItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents _fileSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _copyMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _pasteMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _undoMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _redoMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _editSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _findMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _replaceMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _sortMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _filterMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _refreshMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _viewSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _toolsSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents _optionsMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _aboutMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _lockMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _unlockMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _approveMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _rejectMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _archiveMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _restoreMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _historyMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _auditMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _reportMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _chartMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _mailMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _attachMenuItem As DevExpress.XtraBars.BarButtonItem
+End Class

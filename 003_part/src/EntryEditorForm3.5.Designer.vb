@@ -1,0 +1,55 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+
+Partial Public NotInheritable Class EntryEditorForm3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents _detachMenuItem As BarButtonItem
+    Friend WithEvents _linkMenuItem As BarButtonItem
+    Friend WithEvents _unlinkMenuItem As BarButtonItem
+    Friend WithEvents _shareMenuItem As BarButtonItem
+    Friend WithEvents _printPreviewMenuItem As BarButtonItem
+    Friend WithEvents _logMenuItem As BarButtonItem
+    Friend WithEvents _closeButton As SimpleButton
+    Friend WithEvents _closeLabel As LabelControl
+    Friend WithEvents _closeTextEdit As TextEdit
+    Friend WithEvents _closeMenuItem As BarButtonItem
+    Friend WithEvents _closeNoteTextEdit As TextEdit
+    Friend WithEvents _browseButton As SimpleButton
+    Friend WithEvents _browseMenuItem As BarButtonItem
+    Friend WithEvents _addButton As SimpleButton
+    Friend WithEvents _editButton As SimpleButton
+    Friend WithEvents _removeButton As SimpleButton
+    Friend WithEvents _moveUpButton As SimpleButton
+    Friend WithEvents _moveDownButton As SimpleButton
+    Friend WithEvents _pickMenuItem As BarButtonItem
+    Friend WithEvents _copyButton As SimpleButton
+    Friend WithEvents _pasteButton As SimpleButton
+    Friend WithEvents _undoButton As SimpleButton
+    Friend WithEvents _activeCheck As CheckEdit
+    Friend WithEvents _requiredCheck As CheckEdit
+    Friend WithEvents _lockedCheck As CheckEdit
+    Friend WithEvents _printCheck As CheckEdit
+    Friend WithEvents _exportCheck As CheckEdit
+    Friend WithEvents _applyFilterButton As SimpleButton
+    Friend WithEvents _applyMenuItem As BarButtonItem
+    Friend WithEvents _visibleCheck As CheckEdit
+    Friend WithEvents _previousButton As SimpleButton
+    Friend WithEvents _nextButton As SimpleButton
+    Friend WithEvents _firstButton As SimpleButton
+    Friend WithEvents _pageLabel As LabelControl
+    Friend WithEvents _totalPagesLabel As LabelControl
+    Friend WithEvents _pageLookUp As LookUpEdit
+    Friend WithEvents _pageInfoLabel As LabelControl
+    Friend WithEvents _pageTextEdit As TextEdit
+    Friend WithEvents _moreSubItem As BarSubItem
+    Friend WithEvents _moreMenuItemOne As BarButtonItem
+    Friend WithEvents _moreMenuItemTwo As BarButtonItem
+    Friend WithEvents _moreStatusItem As BarStaticItem
+    Friend WithEvents _summaryTextEditOne As TextEdit
+    Friend WithEvents _summaryTextEditTwo As TextEdit
+    Friend WithEvents _summaryTextEditThree As TextEdit
+    Friend WithEvents _summaryTextEditFour As TextEdit
+    Friend WithEvents _summaryTextEditFive As TextEdit
+    Friend WithEvents _summaryLabel As LabelControl
+End Class

@@ -1,0 +1,395 @@
+Imports DevExpress.XtraEditors
+
+Partial Public NotInheritable Class EntryEditorForm3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub OpenDetailForm(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' A new detail form is created only when this call returns False.
+            If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144891862)) Then
+
+                Dim selectedValue As String
+
+                ' A DBNull selection is passed on as "-1", because selectedValue is a String.
+                If GetRegionLookUp.EditValue Is DBNull.Value Then
+                    selectedValue = -1
+                Else
+                    selectedValue = GetRegionLookUp.EditValue
+                End If
+
+                Dim frmmtk = New CodeGridForm(CallerVerifier.GetString2(-1144124964), String.Empty, selectedValue, True, True, True, GetRegionLookUp, Nothing)
+                ' Because the form is owned, it is minimised and closed together with this window.
+                AddOwnedForm(frmmtk)
+                frmmtk.Show()
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+    Private Sub ConfigureFirstLookup(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' Hides the first column and sizes the popup to its contents. Errors, such as the view
+            ' having no columns yet, are ignored.
+            GetProductSearch.Properties.View.Columns(0).Visible = False
+            GetProductSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            GetProductSearch.Properties.View.BestFitColumns()
+        Catch
+        End Try
+    End Sub
+    Private Sub ConfigureSecondLookup(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            GetSupplierSearch.Properties.View.Columns(0).Visible = False
+            GetSupplierSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            GetSupplierSearch.Properties.View.BestFitColumns()
+        Catch
+        End Try
+    End Sub
+
+    Private Sub ConfigureThirdLookup(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            GetWarehouseSearch.Properties.View.Columns(0).Visible = False
+            GetWarehouseSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            GetWarehouseSearch.Properties.View.BestFitColumns()
+        Catch
+        End Try
+    End Sub
+
+    Private Sub OnAmountChanged1(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' A zero amount is shown in red as a warning. Totals are recalculated after every change
+        ' either way.
+        If AmountTextEdit.EditValue = 0 Then
+            AmountTextEdit.ForeColor = Color.Red
+        Else
+            AmountTextEdit.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged2(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit29.EditValue = 0 Then
+            GetTextEdit29.ForeColor = Color.Red
+        Else
+            GetTextEdit29.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged3(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit27.EditValue = 0 Then
+            GetTextEdit27.ForeColor = Color.Red
+        Else
+            GetTextEdit27.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged4(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit25.EditValue = 0 Then
+            GetTextEdit25.ForeColor = Color.Red
+        Else
+            GetTextEdit25.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged5(ByVal sender As Object, ByVal e As System.EventArgs)
+        If TextEdit23.EditValue = 0 Then
+            TextEdit23.ForeColor = Color.Red
+        Else
+            TextEdit23.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged6(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit21.EditValue = 0 Then
+            GetTextEdit21.ForeColor = Color.Red
+        Else
+            GetTextEdit21.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged7(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit19.EditValue = 0 Then
+            GetTextEdit19.ForeColor = Color.Red
+        Else
+            GetTextEdit19.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged8(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit17.EditValue = 0 Then
+            GetTextEdit17.ForeColor = Color.Red
+        Else
+            GetTextEdit17.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged9(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit15.EditValue = 0 Then
+            GetTextEdit15.ForeColor = Color.Red
+        Else
+            GetTextEdit15.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+
+    Private Sub OnAmountChanged10(ByVal sender As Object, ByVal e As System.EventArgs)
+        If GetTextEdit13.EditValue = 0 Then
+            GetTextEdit13.ForeColor = Color.Red
+        Else
+            GetTextEdit13.ForeColor = Color.Black
+        End If
+        RecalculateTotals()
+    End Sub
+    Private Sub OpenLookupPopup1(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetProductSearch.ShowPopup()
+    End Sub
+    Private Sub OpenLookupPopup2(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetSupplierSearch.ShowPopup()
+    End Sub
+
+    Private Sub OpenLookupPopup3(ByVal sender As Object, ByVal e As System.EventArgs)
+        GetWarehouseSearch.ShowPopup()
+    End Sub
+    Private Sub HideLookupKeyColumn(ByVal sender As Object, ByVal e As System.EventArgs)
+        ItemLookup.Properties.View.Columns(0).Visible = False
+    End Sub
+    Private Sub OpenLookupPopupUnlessSuppressed(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The popup is not opened while _isLoading is set.
+        If Not _isLoading Then ItemLookup.ShowPopup()
+    End Sub
+
+    Private Function ValidateInput() As Boolean
+        Try
+            ' Checks run in order. The first failure shows its message and returns False, so only
+            ' one problem is reported per call.
+            If Not GridHelper.ValidateSearchLookUpEdit(ItemLookup, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144281064)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If Not GridHelper.ValidateLookUpEdit(GetStatusLookUp, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375720)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If Not GridHelper.ValidateLookUpEdit(GetCategoryLookUp, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375813)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If Not GridHelper.ValidateLookUpEdit(GetTypeLookUp, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375420)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If Not GridHelper.ValidateSearchLookUpEdit(GetProductSearch, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143425257)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If Not GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143424840)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If _activeRowIndex = 0 Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375467)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            ' The archived check box makes GetLookUpEdit07 required. With plain And, both sides
+            ' are always evaluated.
+            If Not GridHelper.ValidateLookUpEdit(GetLookUpEdit07, String.Empty, False, False) And GetArchivedCheckEdit.Checked Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143415061)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            If PaymentTypeEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143415242)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                End If
+            End If
+            If GetNoteTextEdit.EditValue > 0 Then
+                If AccountEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Or RemarksEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Then
+                    If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                        DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143427805)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                    End If
+                End If
+            End If
+            If SupplierContactEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Or SupplierEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143422377)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                End If
+            End If
+            ' With plain Or, every condition here is evaluated, and any one of them failing shows
+            ' the same message.
+            If DescriptionEdit.Text.Length = 0 Or GetNoteTextBox.EditValue = 0 Or
+                Not GridHelper.ValidateLookUpEdit(GetUnitLookUp, String.Empty, False, False) Or Not GridHelper.ValidateLookUpEdit(GetOwnerLookUp, String.Empty, False, False) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375194)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+            End If
+            ' An approval level of 0 skips the zero-amount rule, and the rule applies only while
+            ' AmountTextEdit is visible. Level 2 rejects a zero amount. Levels 1 and 3 ask, and
+            ' only Yes lets validation continue. Any other level passes.
+            If _approvalLevel <> 0 Then
+                If AmountTextEdit.Visible Then
+                    If AmountTextEdit.EditValue = 0 Then
+                        If _approvalLevel = 2 Then
+                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143374897)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                        ElseIf _approvalLevel = 1 Or _approvalLevel = 3 Then
+                            ' The default button is the second one, so pressing Enter does not
+                            ' accept a zero amount.
+                            If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375090) + TranslationModule.Translate(CallerVerifier.GetString2(-1143374763))), TranslationModule.Translate(CallerVerifier.GetString2(-1144199927)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                            Else
+                                Return False
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+            ' Each of these checks runs only when its search lookup has a value. It then rejects
+            ' the entry if the paired edit's Tag equals the shared constant.
+            If GridHelper.ValidateSearchLookUpEdit(GetProductSearch, String.Empty, False, False) Then
+                If GetQuantityTextBox.Tag = CallerVerifier.GetString2(-1144099316) Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143374420), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                End If
+            End If
+            If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch, String.Empty, False, False) Then
+                If ContactEdit.Tag = CallerVerifier.GetString2(-1144099316) Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143374471), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                End If
+            End If
+            If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                If DiscountEdit.Tag = CallerVerifier.GetString2(-1144099316) Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143374538), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                End If
+            End If
+            Return True
+        Catch ex As Exception
+            ' Any exception raised during the checks is shown to the user and treated as a failed
+            ' validation.
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    Private Sub RecalculateTotals()
+        Try
+            ' Nothing is recalculated while _allowEdit2 is False, so the amount handlers can
+            ' change colours without touching the totals.
+            If Not _allowEdit2 Then Exit Sub
+            Dim index As Integer
+            Dim grossTotal As Decimal = 0
+
+            Dim lineRow As DataRow
+            Dim taxRate As Decimal = 0
+            Dim taxTotal As Decimal = 0
+            ' _leftControls and _rightControls are paired by index. _retryCount must not exceed
+            ' either list's length. The right edit holds the amount, and the left edit's Tag is
+            ' the key looked up in _lineTable.
+            For index = 0 To _retryCount - 1
+                _targetEdit = _rightControls(index)
+                ' Only amounts above zero count toward gross and tax. Zero and negative lines are
+                ' skipped.
+                If _targetEdit.EditValue > 0 Then
+                    grossTotal = grossTotal + _targetEdit.EditValue
+                    _currentEdit = _leftControls(index)
+                    ' Rows.Find needs a primary key on _lineTable. The key compared is the left
+                    ' edit's Tag, not its text.
+                    lineRow = _lineTable.Rows.Find(_currentEdit.Tag)
+                    If lineRow Is Nothing Then DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143430646)), _currentEdit.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ' _flagOne chooses which rate column is read. Zero uses the column named by
+                    ' MainMenuHelper.EditionName; any other value uses _alternateKeyColumn.
+                    If _flagOne = 0 Then
+                        taxRate = lineRow(MainMenuHelper.EditionName)
+                    Else
+                        taxRate = lineRow(_alternateKeyColumn)
+                    End If
+
+                    If GetActiveCheckEdit.Checked Then
+                        ' When prices include tax, this sums each line's pre-tax part, not its
+                        ' tax. Example: 110 at a rate of 10 adds 110 / 1.10 = 100.00.
+                        taxTotal = taxTotal + Math.Round(_targetEdit.EditValue / (1 + (taxRate / 100)), 2, MidpointRounding.AwayFromZero)
+                    Else
+                        ' Without tax included, the line's tax is added, rounded half away from
+                        ' zero to 2 places. Example: 100 at 10 adds 10.00.
+                        taxTotal = taxTotal + Math.Round((_targetEdit.EditValue * taxRate) / 100, 2, MidpointRounding.AwayFromZero)
+                    End If
+
+                End If
+            Next
+
+            ' Both branches end with the same three fields. Example: one line of 110 at 10% with
+            ' tax included gives AreaEdit 110, BranchEdit 100, NetAmountEdit 10. One line of 100
+            ' at 10% without it gives BranchEdit 100, NetAmountEdit 10, AreaEdit 110.
+            If GetActiveCheckEdit.Checked Then
+                AreaEdit.EditValue = grossTotal
+                BranchEdit.EditValue = taxTotal
+                NetAmountEdit.EditValue = AreaEdit.EditValue - BranchEdit.EditValue
+            Else
+                BranchEdit.EditValue = grossTotal
+                NetAmountEdit.EditValue = taxTotal
+                AreaEdit.EditValue = BranchEdit.EditValue + NetAmountEdit.EditValue
+            End If
+
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143430239) + ex.Message.ToString, 10000)
+        End Try
+    End Sub
+
+    Private Sub AppendEnabledText(ByVal edit As DevExpress.XtraEditors.TextEdit, ByRef result As String)
+        Try
+            ' Only enabled, non-empty edits are appended. Each one adds its text followed by the
+            ' separator, so a non-empty result ends with a separator.
+            If edit.Enabled And edit.Text.Length > 0 Then
+                result += edit.Text + CallerVerifier.GetString2(-1144108132)
+            End If
+        Catch
+
+        End Try
+    End Sub
+
+    Private Sub OnReloadClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadHeaderInfo()
+    End Sub
+
+    Private Sub LoadHeaderInfo()
+        Try
+            If _isDeleted Then Exit Sub
+            ' The header text, approval level and pending count are cleared before the selection
+            ' check. An empty selection therefore leaves them at their reset values.
+            GetInputTextBox02.Text = ""
+            _approvalLevel = 0
+            _pendingCount = 0
+            If Not GridHelper.ValidateSearchLookUpEdit(ItemLookup, String.Empty, False, False) Then Exit Sub
+            ' Single quotes in the selected key are doubled before the key is placed inside the
+            ' query text.
+            Query = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295550) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) & _
+                CallerVerifier.GetString2(-1143430209) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015514), CallerVerifier.GetString2(-1144099316)) & _
+                CallerVerifier.GetString2(-1143430336) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293607) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293151) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) & _
+                CallerVerifier.GetString2(-1144832919) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832906), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143430374) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143374129) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015881), CallerVerifier.GetString2(-1144099316)) & _
+                CallerVerifier.GetString2(-1143015929) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015446), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143374127) & ItemLookup.EditValue.ToString.Replace("'", "''") & CallerVerifier.GetString2(-1144100262)
+            Dim reader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
+            If reader.HasRows Then
+                ' Only the first returned row is read.
+                reader.Read()
+                Mode = reader(CallerVerifier.GetString2(-1144295311))
+                _approvalLevel = reader(CallerVerifier.GetString2(-1143374229))
+                GetInputTextBox02.Text = Format(reader(CallerVerifier.GetString2(-1143429975)), CallerVerifier.GetString2(-1144105114)) + CallerVerifier.GetString2(-1144118488) + reader(CallerVerifier.GetString2(-1144833012)) _
+                + CallerVerifier.GetString2(-1144118488) + reader(CallerVerifier.GetString2(-1144374720))
+                ' _pendingCount is taken from its column only when this other column is non-zero.
+                ' Otherwise it stays 0.
+                If reader(CallerVerifier.GetString2(-1143014935)) = 0 Then
+                    _pendingCount = 0
+                Else
+                    _pendingCount = reader(CallerVerifier.GetString2(-1143014928))
+                End If
+            Else
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+
+            reader.Close()
+            reader = Nothing
+            ' BuildHeader runs only after a row has been read.
+            BuildHeader()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            ' This Finally block also runs on every early Exit Sub above. SyncLineEdits therefore
+            ' runs whether the selection is empty, no row is found, or the load succeeds.
+            SyncLineEdits()
+        End Try
+    End Sub
+
+End Class

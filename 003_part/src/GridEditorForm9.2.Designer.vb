@@ -1,0 +1,56 @@
+Partial NotInheritable Class GridEditorForm9
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents MainBarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents ToolBar As DevExpress.XtraBars.Bar
+    Friend WithEvents StatusBar As DevExpress.XtraBars.Bar
+    Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RightDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents ShowToolbarItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ShowStatusBarItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents OpenItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SaveItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ShowGridItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents StatusTextItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents StatusCountItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents StatusUserItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents StatusTimeItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents DataGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DataGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridPrintItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridContextMenu As ContextMenuStrip
+    Friend WithEvents FileMenuItem As ToolStripMenuItem
+    Friend WithEvents FileNewMenuItem As ToolStripMenuItem
+    Friend WithEvents FileOpenMenuItem As ToolStripMenuItem
+    Friend WithEvents FileSeparator As ToolStripSeparator
+    Friend WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EditSeparator As ToolStripSeparator
+    Friend WithEvents CopyItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PasteItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ViewMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewGridMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewStatusMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewToolbarMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewFilterMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewSortMenuItem As ToolStripMenuItem
+    Friend WithEvents AutoWidthItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ThirdRecordMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewGroupMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewSummaryMenuItem As ToolStripMenuItem
+    Friend WithEvents ResetFlagsMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewPreviewMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewAutoFilterMenuItem As ToolStripMenuItem
+    Friend WithEvents ExportCsvItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExportXmlItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ZoomEditItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents ZoomComboBox As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents StatusFilterItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents ShowPreviewItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ViewHelpMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents HelpAboutMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As ToolStripMenuItem
+End Class

@@ -1,0 +1,4 @@
+Partial NotInheritable Class GroupedReport2
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,6 @@
+Imports DevExpress.XtraReports.UI
+
+Partial Public NotInheritable Class ListingReport11
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class MainForm3
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

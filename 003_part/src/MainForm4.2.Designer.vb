@@ -1,0 +1,4 @@
+Partial Public NotInheritable Class MainForm4
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,73 @@
+Partial Public Class MainForm4
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents contextRefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents exportPdfButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents exportExcelButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents exportCsvButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents exportHtmlButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents exportImageButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents deleteItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents editItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents copyItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents firstPageButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lastPageButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem26 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem27 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents helpItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents contextZoomMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextPageMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValueToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValueToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents imageEditor As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+    Friend WithEvents imageEditItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents previewEditor As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+    Friend WithEvents previewCheck As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents contextPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextThumbnailMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Bounds are saved before the slot is cleared. Any exception is swallowed, so closing
+        ' always completes, but a failed save skips SetSlot67.
+        Try
+            FormLauncher.SaveFormBounds(Me)
+            ServiceRegistry.SetSlot67(Nothing)
+        Catch
+
+        End Try
+    End Sub
+    Dim orderList As String
+    Private Sub LoadData()
+        Try
+            ' Only rows with innerUID equal to the literal '1' are loaded.
+            Dim dtInvListData As DataTable = DataAccess2.FillDataTable(orderList, "select * from wms_SupplierOrderStockUpdate_temp where innerUID='1'")
+            ' The tick column is added after the fill because the query does not return it. Rows
+            ' already loaded take the default False, which satisfies AllowDBNull = False.
+            Dim invRow As New DataColumn With {.ColumnName = "invoice", .DataType = System.Type.GetType("System.Boolean"), .AllowDBNull = False, .DefaultValue = False}
+            dtInvListData.Columns.Add(invRow)
+            ' Place the tick column second, at index 1, so it sits beside the first data column
+            ' rather than at the end of the grid.
+            dtInvListData.Columns("invoice").SetOrdinal(1)
+            MainGrid.DataSource = dtInvListData.DefaultView
+        Catch ex As Exception
+            ' On failure the grid keeps whatever data source it had before.
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        End Try
+    End Sub
+    Private Sub DisableColumnEditing()
+
+        ' Covers every column present at the time of the call, the tick column included. Columns
+        ' added later stay editable.
+        For i As Integer = 0 To MainGridView.Columns.Count - 1
+            MainGridView.Columns(i).OptionsColumn.AllowEdit = False
+        Next
+
+    End Sub
+
+End Class

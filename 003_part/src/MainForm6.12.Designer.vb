@@ -1,0 +1,49 @@
+Partial Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Button409 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button410 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem112 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button411 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button412 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button413 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button414 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button415 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem113 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button416 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button417 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button418 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem114 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem115 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button419 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button420 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button421 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button422 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button423 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button424 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem116 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button425 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button426 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button427 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem117 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button428 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button429 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button430 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button431 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button432 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button433 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button434 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button435 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button436 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button437 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button438 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button439 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button440 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem118 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button441 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button442 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem119 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button443 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button444 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button445 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,48 @@
+Partial Public NotInheritable Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Button479 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button480 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents Button481 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem126 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button482 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button483 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button484 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button485 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button486 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button487 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem127 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button488 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button489 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem128 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button490 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button491 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button492 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button493 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button494 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button495 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button496 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button497 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button498 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button499 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button500 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button501 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button502 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button503 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button504 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem129 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button505 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button506 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button507 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button508 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button509 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button510 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolTipController As DevExpress.Utils.DefaultToolTipController
+    Friend WithEvents Button511 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button512 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button513 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button514 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem130 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button515 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,49 @@
+Partial Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Button283 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button293 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button303 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button313 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button323 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button332 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button343 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button352 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button36 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button37 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button38 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button39 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button40 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem15 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button41 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button42 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem16 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button43 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button44 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button45 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button46 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem17 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem18 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button47 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button48 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button49 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button50 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button51 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button52 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button53 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem19 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button54 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button55 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button56 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button57 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem20 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button58 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button59 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button60 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button61 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem21 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button62 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button63 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button64 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button65 As DevExpress.XtraBars.BarButtonItem
+End Class

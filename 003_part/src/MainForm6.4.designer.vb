@@ -1,0 +1,49 @@
+Partial Public NotInheritable Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SubItem22 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem23 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button66 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button67 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button68 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button69 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button70 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem24 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button71 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button72 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem25 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button73 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button74 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button75 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button76 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button77 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem26 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button78 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button79 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem27 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button80 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button81 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem28 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem29 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button82 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem30 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button83 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button84 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button85 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button86 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button87 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button88 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button89 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem31 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button90 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button91 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button92 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem32 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button93 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button94 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button95 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents RunDetailsButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DetailsAlertControl As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents ExtraAlertControl As DevExpress.XtraBars.Alerter.AlertControl
+End Class

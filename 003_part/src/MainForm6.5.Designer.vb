@@ -1,0 +1,51 @@
+Partial Public NotInheritable Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GetButtonItem01 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button98 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSubItem01 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetSubItem02 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem03 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem35 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button100 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem05 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSubItem04 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem06 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem07 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem08 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem09 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem37 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button106 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button107 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSubItem06 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem39 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button111 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem18 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetStaticItem01 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Button115 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSubItem08 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem21 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button118 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetOpenFileDialog As OpenFileDialog
+    Friend WithEvents GetSubItem09 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetSubItem10 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem23 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button1222 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem27 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem29 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSubItem11 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetButtonItem30 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem31 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem33 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetButtonItem34 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,52 @@
+Partial Public NotInheritable Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Button164 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button165 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button166 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button167 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem51 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarSubItem02 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button168 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button169 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarSubItem03 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem54 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button170 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button171 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem55 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarItem09 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button173 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarSubItem062 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button174 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents HyperLinkEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemHyperLinkEdit
+    Friend WithEvents Button175 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarSubItem07 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem58 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button178 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button179 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button181 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button1822 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button1832 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem59 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button184 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button185 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button186 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem60 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem61 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button187 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button188 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem62 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button189 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button190 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button191 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button1922 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button1932 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button194 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button195 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button196 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button197 As DevExpress.XtraBars.BarButtonItem
+
+End Class

@@ -1,0 +1,50 @@
+Partial Public NotInheritable Class MainForm6
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Button264 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button265 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button266 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button267 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button268 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem79 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button269 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem80 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button270 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button271 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem81 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button272 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem82 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button273 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button274 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button275 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button276 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button277 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button278 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button279 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button280 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem83 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button281 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem84 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button2822 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem85 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button2832 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button284 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button285 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button286 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button287 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button288 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button289 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem86 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button290 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button291 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button2922 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem87 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Button2932 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button294 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SubItem88 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SubItem89 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents StaticItem11 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents Button295 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button296 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,105 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Grid
+
+Partial Public NotInheritable Class RecordEditForm2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Required by the Windows Form Designer
+
+    Private ReplaceExisting As Boolean = False
+    ''' <summary>
+    ''' Field initializers like this run before the constructor body, so this text is resolved
+    ''' before InitializeComponent.
+    ''' </summary>
+    Private _formTitle As String = CallerVerifier.GetString2(-1144212234)
+    Private _bindingControls As List(Of Control) = New List(Of Control)
+    Private _stringList1 As List(Of String) = New List(Of String)
+    Private _stringList2 As List(Of String) = New List(Of String)
+    Private _stringList3 As List(Of String) = New List(Of String)
+    Private _flag4 As Boolean = False
+    Private _sourceText As String
+    Private _statusLabel As ToolStripLabel
+    Private _gridView As GridView
+    Private _title2 As String = CallerVerifier.GetString2(-1144410311)
+    Private _previousRecord As ProcessingState.ColumnLists = Nothing
+    Private _text3 As String = CallerVerifier.GetString2(-1144101327)
+    Private _stringList4 As List(Of String) = New List(Of String)
+    Private _changedValues As List(Of String) = New List(Of String)
+    Private _pendingNotes As List(Of String) = New List(Of String)
+    Private _columnNames As List(Of String) = New List(Of String)
+    Private _hiddenColumns As List(Of String) = New List(Of String)
+    Private _columnTypes As List(Of String) = New List(Of String)
+    Private _parameters As List(Of String) = New List(Of String)
+    Private _lookUpRepository1 As RepositoryItemLookUpEdit = New RepositoryItemLookUpEdit
+    Private _categoryLookupEditor As RepositoryItemLookUpEdit = New RepositoryItemLookUpEdit
+    Private _searchLookUpItem As RepositoryItemSearchLookUpEdit = New RepositoryItemSearchLookUpEdit
+    Private _amountCalcEditor As New RepositoryItemCalcEdit With {.ShowCloseButton = True, .ValidateOnEnterKey = True}
+    Private _flag7 As Boolean = False
+    Public Bradezo As Boolean = False
+    Public _includeExtras As Boolean = False
+    Private _flag11 As Boolean = False
+    Private IsLoading As Boolean = False
+    ''' <summary>
+    ''' These public lists start empty rather than Nothing, so callers can add to them right away.
+    ''' </summary>
+    Public _selectedIds As New List(Of Integer)
+    Public _amounts As New List(Of Decimal)
+    Private _flag13 As Boolean = False
+    Private _autoSave As Boolean = False
+    Private _number9 As Integer = 0
+    Private PendingNumber As Integer = 0
+    Public AmountMode As Byte = 0
+    Public CategoryLabel As String = String.Empty
+    ''' <summary>
+    ''' Decimal keeps money totals free of binary floating-point rounding.
+    ''' </summary>
+    Private _totalAmount As Decimal = 0D
+    Private ItemCodes As New List(Of String)
+    Private ItemLabels As New List(Of String)
+    Private ItemAmounts As New List(Of String)
+    Private _flag14 As Boolean = False
+    Private _maxRows As Integer = 0
+    Private _amount12 As Decimal = 0D
+    Private _flag15 As Boolean = True
+    Private _flag16 As Boolean = False
+
+    ''' <summary>
+    ''' Only isLocked is required; every other argument may arrive as Nothing or empty, and recordId
+    ''' defaults to 0.
+    ''' </summary>
+    Public Sub New(ByVal isLocked As Boolean, Optional recordId As Integer = 0, Optional flag3 As Boolean = False, Optional ownerForm As XtraForm = Nothing, Optional gridControl As GridControl = Nothing, Optional sourceText As String = "", Optional statusLabel As ToolStripLabel = Nothing, Optional gridView As GridView = Nothing, Optional allowedValues As List(Of String) = Nothing, Optional itemList As List(Of String) = Nothing, Optional additionalInfo As String = "")
+
+        ' Bu çağrı Tasarımcı için gereklidir.
+        InitializeComponent()
+
+        ' InitializeComponent() bölümünden sonra ilk eklenen kodu yürütün.
+        _isLocked = isLocked
+        _recordId = recordId
+        ' The lists are kept by reference, not copied, so later changes the caller makes to
+        ' allowedValues or itemList are seen by this form, and the other way round.
+        _allowedValues = allowedValues
+        _itemList = itemList
+        _additionalInfo = additionalInfo
+        _flag3 = flag3
+        _ownerForm = ownerForm
+        _gridControl = gridControl
+        _sourceText = sourceText
+        _statusLabel = statusLabel
+        _gridView = gridView
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' components stays Nothing when the designer created no container-held components, hence
+        ' the check before disposing it.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' Runs even when components is Nothing, so the base form's own cleanup always happens.
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

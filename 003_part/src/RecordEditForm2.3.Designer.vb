@@ -1,0 +1,60 @@
+Partial Public NotInheritable Class RecordEditForm2
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents barButton18 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents separator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents label26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents separator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents subItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barButton19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton21 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton22 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton23 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lookUp4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents text23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents button5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents barButton24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton25 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton26 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents separator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents barButton27 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barButton28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents checkItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents check1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents check2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents label28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lookUp5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents tabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents label29 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label31 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents text24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents text25 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents text26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents text27 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents label32 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents memo1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents button6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents menuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents primaryMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,321 @@
+Imports DevExpress.Data
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Grid
+
+Partial Public NotInheritable Class RecordEditForm2
+    Inherits XtraForm
+
+#Region "Consulta de datos"
+
+#Region "Lookup"
+
+    ''' <summary>
+    ''' Metodo para la realizacion de la busqueda en la base de datos
+    ''' </summary>
+    ''' <param name="forceReload"></param>
+    Private Sub RefreshSearchLookUp(forceReload As Boolean)
+
+        Try
+
+            If Not GridHelper.HasSearchLookUpDataSource(_searchLookUpItem) Or forceReload Then
+
+                Dim sourceText As String = CallerVerifier.GetString2(-1142754406)
+
+                If DataAccess.IsDirty Then
+
+                    sourceText = CallerVerifier.GetString2(-1142754437) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1142754469)
+
+                End If
+
+                Dim joinText As String = CallerVerifier.GetString2(-1142754513)
+                Dim orderText As String = CallerVerifier.GetString2(-1142749975)
+                Dim filterText As String = String.Empty
+                If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp(), String.Empty, False, False) Then
+                    joinText = CallerVerifier.GetString2(-1142754264) + GetPrimaryLookUp().Text + CallerVerifier.GetString2(-1144186110)
+                    orderText = CallerVerifier.GetString2(-1142750173)
+                    filterText = CallerVerifier.GetString2(-1142754017) & GetPrimaryLookUp().EditValue & CallerVerifier.GetString2(-1144219520)
+                End If
+                _searchLookUpItem.Tag = CallerVerifier.GetString2(-1142409018) &
+                          IIf(FormLauncher.CodeChars(2) = CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1143286069) & IIf(DatabaseHelper.ServerMode = 1, CallerVerifier.GetString2(-1144249874), CallerVerifier.GetString2(-1144247675)) & CallerVerifier.GetString2(-1143286053), String.Empty) &
+                          CallerVerifier.GetString2(-1142749838) &
+                          joinText &
+                          CallerVerifier.GetString2(-1144066343) &
+                          IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1143014582), CallerVerifier.GetString2(-1143014145)) &
+                          CallerVerifier.GetString2(-1143014224) &
+                          MainMenuHelper.EditionName &
+                          CallerVerifier.GetString2(-1143014397) &
+                          CallerVerifier.GetString2(-1142749451) &
+                          sourceText &
+                          CallerVerifier.GetString2(-1142749222) &
+                          orderText &
+                          filterText &
+                          CallerVerifier.GetString2(-1143203302)
+
+                GridHelper.BindSearchLookUpFromQuery(_searchLookUpItem, _searchLookUpItem.View, _searchLookUpItem.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
+
+                GetGridControl().RepositoryItems.Add(_searchLookUpItem)
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)).ColumnEdit = _searchLookUpItem
+
+                _searchLookUpItem.View.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397)))
+                _searchLookUpItem.View.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517827), CallerVerifier.GetString2(-1144033397)))
+
+            End If
+
+            _searchLookUpItem.View.OptionsView.ShowAutoFilterRow = True
+
+            _searchLookUpItem.View.OptionsFind.AlwaysVisible = True
+
+        Catch ex As Exception
+
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143013445) + ex.Message.ToString(), 10000)
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Metodo para la creacion de los repositorios
+    ''' </summary>
+    Private Sub ConfigureLookUpColumns()
+
+        Try
+
+            '#########################################################################################################################
+            '                       Repositorio Lookup Edit
+            '#########################################################################################################################'
+
+            RefreshSearchLookUp(False)
+
+            If Not GridHelper.HasLookUpDataSource(_categoryLookupEditor) Then
+
+                _categoryLookupEditor.Tag = CallerVerifier.GetString2(-1144246764) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144246381), String.Empty, False) &
+                          CallerVerifier.GetString2(-1144246428)
+
+                GridHelper.BindRepositoryLookUpFromFile(_categoryLookupEditor, _categoryLookupEditor.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246483), String.Empty, False, 14)
+
+                GetGridControl().RepositoryItems.Add(_categoryLookupEditor)
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _categoryLookupEditor
+                _textItemPrimary = GridHelper.CreatePrecisionTextEdit(FormLauncher.UnitPrecision, FormLauncher.UnitPrecision)
+                GetGridControl().RepositoryItems.Add(_textItemPrimary)
+
+                _textItemSecondary = GridHelper.CreatePrecisionTextEdit(FormLauncher.QuantityPrecision, FormLauncher.QuantityPrecision)
+                GetGridControl().RepositoryItems.Add(_textItemSecondary)
+
+                _textItemAmount = GridHelper.CreatePrecisionTextEdit(FormLauncher.ColorSchemeIndex, FormLauncher.ColorSchemeIndex)
+                GetGridControl().RepositoryItems.Add(_textItemAmount)
+
+                _textItemFlag = GridHelper.CreatePrecisionTextEdit(2, 2)
+                GetGridControl().RepositoryItems.Add(_textItemFlag)
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)).ColumnEdit = _textItemFlag
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144122903)).ColumnEdit = _textItemAmount
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).ColumnEdit = _textItemFlag
+
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362181)).ColumnEdit = _textItemFlag
+
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362161)).ColumnEdit = _textItemFlag
+                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362093)).ColumnEdit = _textItemFlag
+
+                If FormLauncher.IsPosted Then
+
+                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _amountCalcEditor
+
+                Else
+
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _textItemPrimary
+
+                End If
+
+                If FormLauncher.IsApproved Then
+
+                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _amountCalcEditor
+
+                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _amountCalcEditor
+
+                Else
+
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _textItemSecondary
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _textItemSecondary
+
+                End If
+
+                If FormLauncher.IsCancelled Then
+
+                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _amountCalcEditor
+
+                Else
+
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _textItemAmount
+
+                End If
+
+                If FormLauncher.IsPrinted Then
+
+                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _amountCalcEditor
+
+                Else
+
+                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _textItemAmount
+
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Metodo para crear la columna de diferencia entre lo que se asigno a la bodega frente al conteo fisico
+    ''' </summary>
+    Private Sub AddComputedColumns()
+
+        Try
+
+            If GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144011206)) IsNot Nothing Then Exit Sub
+
+            Dim seccion As New GridColumn()
+            seccion.FieldName = CallerVerifier.GetString2(-1144011206)
+
+            seccion.Caption = CallerVerifier.GetString2(-1144209964)
+
+            seccion.UnboundType = UnboundColumnType.Decimal
+            seccion.UnboundExpression = CallerVerifier.GetString2(-1144210045)
+
+            seccion.OptionsColumn.AllowEdit = False
+            seccion.DisplayFormat.FormatType = FormatType.Numeric
+            seccion.DisplayFormat.FormatString = CallerVerifier.GetString2(-1144251394) + FormLauncher.ColorSchemeIndex.ToString()
+            seccion.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
+            seccion.VisibleIndex = 8
+            GetSecondaryGridView().Columns.Add(seccion)
+
+            seccion = New GridColumn()
+            seccion.FieldName = CallerVerifier.GetString2(-1144745488)
+
+            seccion.UnboundType = UnboundColumnType.Integer
+            seccion.UnboundExpression = CallerVerifier.GetString2(-1144475816)
+
+            seccion.OptionsColumn.AllowEdit = False
+            seccion.VisibleIndex = 100
+            seccion.OptionsColumn.ShowInCustomizationForm = False
+            GetSecondaryGridView().Columns.Add(seccion)
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).OptionsColumn.AllowEdit = False
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).AppearanceCell.BackColor = Color.LemonChiffon
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).Caption = CallerVerifier.GetString2(-1144745513)
+
+            seccion = New GridColumn()
+            seccion.FieldName = CallerVerifier.GetString2(-1143014818)
+
+            seccion.Caption = CallerVerifier.GetString2(-1142752631)
+
+            seccion.UnboundType = UnboundColumnType.Decimal
+            seccion.UnboundExpression = CallerVerifier.GetString2(-1142752656)
+
+            seccion.OptionsColumn.AllowEdit = True
+            seccion.VisibleIndex = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).VisibleIndex + 1
+            seccion.OptionsColumn.ShowInCustomizationForm = False
+            GetSecondaryGridView().Columns.Add(seccion)
+
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143014818)).ColumnEdit = _textItemAmount
+
+
+        Catch ex As Exception
+
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142749375) + ex.Message.ToString(), 10000)
+
+        End Try
+
+    End Sub
+
+#End Region
+
+    Private Sub ConfigureGridView(gridView As GridView)
+
+        Try
+
+            GetSecondaryGridView().Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517773), CallerVerifier.GetString2(-1144033904)))
+            GetSecondaryGridView().Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517823), CallerVerifier.GetString2(-1144033904)))
+            AddComputedColumns()
+
+            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144101327))
+
+            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745669))
+
+            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745488))
+
+            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144506837))
+
+            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745529))
+
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837)).OptionsColumn.AllowEdit = False
+
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)).Width = 80
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)).Width = 230
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144309511)).Width = 80
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)).Width = 60
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).Width = 55
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).Width = 60
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).Width = 60
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).Width = 70
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)).Width = 50
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144122903)).Width = 60
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144011206)).Width = 70
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362181)).Width = 50
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362161)).Width = 50
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362093)).Width = 50
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)).Width = 40
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144110079)).Width = 70
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).Width = 80
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144746504)).Width = 45
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)).Width = 80
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).Width = 70
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).Width = 40
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143014818)).Width = 40
+
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144126548), FormLauncher.UnitPrecision)
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144212035), FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144212110), FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144010416), FormLauncher.ColorSchemeIndex)
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144122903), FormLauncher.ColorSchemeIndex)
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144110079), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144113078), FormLauncher.ColorSchemeIndex)
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144123361), 2)
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143362181), 2)
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143362161), 2)
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143362093), 2)
+
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144229648), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143014818), FormLauncher.ColorSchemeIndex)
+
+            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
+
+            GridHelper.FixColumns(GetGridControl(), GetSecondaryGridView(), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480086), String.Empty))
+
+        Catch ex As Exception
+
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142749358) + ex.Message.ToString(), 10000)
+
+        End Try
+
+    End Sub
+
+#End Region
+
+End Class

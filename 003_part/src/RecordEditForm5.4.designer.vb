@@ -1,0 +1,51 @@
+Partial Class RecordEditForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents MenuItemPrimary As ToolStripMenuItem
+    Friend WithEvents StatusLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TitleLabel3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RegionLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ReportMenuItem As ToolStripMenuItem
+    Friend WithEvents PrintButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FooterLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NoteTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MainTabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents DetailsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents HistoryTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents AmountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TaxTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DiscountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents QuantityTextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents UnitPriceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CodeTextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RemarksTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferenceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SkuTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BarcodeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ColorTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DateValueTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents WeightTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents HeightTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit43 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DepthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LengthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ContactTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EmailTextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CommentMemoEdit As DevExpress.XtraEditors.MemoExEdit
+    Friend WithEvents DueDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TextEdit49 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents WidthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferenceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ShippingLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents NoticeLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BillingLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SearchTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExitButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SeparatorItem As ToolStripSeparator
+    Friend WithEvents FilterTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CustomerTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents HelpLabel As DevExpress.XtraEditors.LabelControl
+End Class

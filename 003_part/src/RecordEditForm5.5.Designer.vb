@@ -1,0 +1,56 @@
+Partial Public NotInheritable Class RecordEditForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents SetLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SetMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolbarButton32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents EntryTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EntryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUp10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ToolbarButton34 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetBarButton4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SimpleButton10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SubItem03 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarButton36 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolbarButton37 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton38 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton39 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton40 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolbarButton41 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Label41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUp11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents MenuSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolbarButton42 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton43 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton44 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem41 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubItem04 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolbarButton45 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton46 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Label42 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit56 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ToolbarButton47 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class RecordEditForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ButtonItem01 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem012 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem02 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents InfoLabel01 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DatePicker01 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents EditItem01 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents ProgressBar01 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Friend WithEvents LookUpSelector01 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoLabel02 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MenuItem02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem03 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CheckBox01 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RefreshTimer01 As System.Windows.Forms.Timer
+    Friend WithEvents MenuItem032 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSeparator012 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem042 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem04 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem05 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem062 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem072 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HideNameColumnMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem06 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem07 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem08 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem09 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActionButton03 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents MenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoLabel03 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SearchSelector01 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents ResultsGrid01 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ActionButton04 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents MenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuGroup01 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem15 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MenuGroup02 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ButtonItem16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonItem18 As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,53 @@
+Partial Public NotInheritable Class RecordEditForm5
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ToolbarButton65 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstMenuItem As ToolStripMenuItem
+    Friend WithEvents SecondMenuItem As ToolStripMenuItem
+    Friend WithEvents ThirdMenuItem As ToolStripMenuItem
+    Friend WithEvents FourthBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MoveDownBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SixthBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SeventhBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents firstSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents EighthBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents MainToolTip As DevExpress.Utils.ToolTipController
+    Friend WithEvents SecondSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents NinthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MainSplitContainer As DevExpress.XtraGrid.GridSplitContainer
+    Friend WithEvents FourthMenuItem As ToolStripMenuItem
+    Friend WithEvents FifthMenuItem As ToolStripMenuItem
+    Friend WithEvents TenthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SixthMenuItem As ToolStripMenuItem
+    Friend WithEvents EleventhBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents twelfthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SeventhMenuItem As ToolStripMenuItem
+    Friend WithEvents thirteenthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstSimpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SecondTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents firstLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents FirstGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents SecondSimpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ThirdSimpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EighthMenuItem As ToolStripMenuItem
+    Friend WithEvents FourteenthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SecondCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FourthSimpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FifthSimpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FifteenthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SixteenthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ThirdCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents MainCalcEdit As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents MainTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ThirdLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SecondLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents secondGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents SixthSimpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents thirdTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FourthLabel As DevExpress.XtraEditors.LabelControl
+
+End Class

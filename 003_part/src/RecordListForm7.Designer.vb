@@ -1,0 +1,456 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class RecordListForm7
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim SuperToolTip1 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem1 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem1 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RecordListForm7))
+        Dim ToolTipSeparatorItem1 As DevExpress.Utils.ToolTipSeparatorItem = New DevExpress.Utils.ToolTipSeparatorItem()
+        Dim ToolTipTitleItem2 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim SuperToolTip2 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem3 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem2 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim SuperToolTip3 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem4 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem3 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim SuperToolTip4 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem5 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem4 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim SuperToolTip5 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem6 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem5 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim ToolTipSeparatorItem2 As DevExpress.Utils.ToolTipSeparatorItem = New DevExpress.Utils.ToolTipSeparatorItem()
+        Dim ToolTipTitleItem7 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim SuperToolTip6 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem8 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem6 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim ToolTipSeparatorItem3 As DevExpress.Utils.ToolTipSeparatorItem = New DevExpress.Utils.ToolTipSeparatorItem()
+        Dim ToolTipTitleItem9 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim SuperToolTip7 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
+        Dim ToolTipTitleItem10 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Dim ToolTipItem7 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
+        Dim ToolTipSeparatorItem4 As DevExpress.Utils.ToolTipSeparatorItem = New DevExpress.Utils.ToolTipSeparatorItem()
+        Dim ToolTipTitleItem11 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
+        Me.BarManager = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.MainMenuBar = New DevExpress.XtraBars.Bar()
+        Me.RefreshItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.FindItem = New DevExpress.XtraBars.BarCheckItem()
+        Me.AutoFilterItem = New DevExpress.XtraBars.BarCheckItem()
+        Me.PrintPreviewItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.RightInfoItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.StatusBar = New DevExpress.XtraBars.Bar()
+        Me.AddItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.SaveItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.DeleteItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.TopDock = New DevExpress.XtraBars.BarDockControl()
+        Me.BottomDock = New DevExpress.XtraBars.BarDockControl()
+        Me.LeftDock = New DevExpress.XtraBars.BarDockControl()
+        Me.RightDock = New DevExpress.XtraBars.BarDockControl()
+        Me.FieldListItem = New DevExpress.XtraBars.BarCheckItem()
+        Me.PrintItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.RecordCountItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.UserInfoItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.PageInfoItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.GridControl = New DevExpress.XtraGrid.GridControl()
+        Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.RefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.SelectAllMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearSelectionMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        CType(Me.BarManager, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GridContextMenu.SuspendLayout()
+        CType(Me.GridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BarManager
+        '
+        Me.BarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.MainMenuBar, Me.StatusBar})
+        Me.BarManager.DockControls.Add(Me.TopDock)
+        Me.BarManager.DockControls.Add(Me.BottomDock)
+        Me.BarManager.DockControls.Add(Me.LeftDock)
+        Me.BarManager.DockControls.Add(Me.RightDock)
+        Me.BarManager.Form = Me
+        Me.BarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.FieldListItem, Me.DeleteItem, Me.FindItem, Me.PrintItem, Me.RefreshItem, Me.AutoFilterItem, Me.RightInfoItem, Me.SaveItem, Me.PrintPreviewItem, Me.AddItem})
+        Me.BarManager.MainMenu = Me.MainMenuBar
+        Me.BarManager.MaxItemId = 15
+        Me.BarManager.StatusBar = Me.StatusBar
+        '
+        'MainMenuBar
+        '
+        Me.MainMenuBar.BarName = "Main menu"
+        Me.MainMenuBar.DockCol = 0
+        Me.MainMenuBar.DockRow = 0
+        Me.MainMenuBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.MainMenuBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.RefreshItem), New DevExpress.XtraBars.LinkPersistInfo(Me.FindItem), New DevExpress.XtraBars.LinkPersistInfo(Me.AutoFilterItem), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintPreviewItem), New DevExpress.XtraBars.LinkPersistInfo(Me.RightInfoItem)})
+        Me.MainMenuBar.OptionsBar.AllowQuickCustomization = False
+        Me.MainMenuBar.OptionsBar.DrawDragBorder = False
+        Me.MainMenuBar.OptionsBar.MultiLine = True
+        Me.MainMenuBar.OptionsBar.UseWholeRow = True
+        Me.MainMenuBar.Text = "Main menu"
+        '
+        'RefreshItem
+        '
+        Me.RefreshItem.Caption = "Nuova consegna"
+        Me.RefreshItem.Id = 7
+        Me.RefreshItem.ImageOptions.Image = ImageResources.GetBitmap083()
+        Me.RefreshItem.Name = "RefreshItem"
+        Me.RefreshItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        '
+        'FindItem
+        '
+        Me.FindItem.AllowRightClickInMenu = False
+        Me.FindItem.Caption = "Apri dettagli"
+        Me.FindItem.Id = 5
+        Me.FindItem.ImageOptions.Image = ImageResources.BitmapResource058()
+        Me.FindItem.Name = "FindItem"
+        Me.FindItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        '
+        'AutoFilterItem
+        '
+        Me.AutoFilterItem.Caption = "Visualizza Id"
+        Me.AutoFilterItem.Id = 8
+        Me.AutoFilterItem.ImageOptions.Image = ImageResources.BitmapResource068()
+        Me.AutoFilterItem.Name = "AutoFilterItem"
+        Me.AutoFilterItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        '
+        'PrintPreviewItem
+        '
+        Me.PrintPreviewItem.Caption = "Stampe"
+        Me.PrintPreviewItem.Id = 12
+        Me.PrintPreviewItem.ImageOptions.Image = ImageResources.LoadBitmap049()
+        Me.PrintPreviewItem.Name = "PrintPreviewItem"
+        Me.PrintPreviewItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        '
+        'RightInfoItem
+        '
+        Me.RightInfoItem.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.RightInfoItem.Id = 9
+        Me.RightInfoItem.ImageOptions.Image = ImageResources.GetBitmap49()
+        Me.RightInfoItem.Name = "RightInfoItem"
+        Me.RightInfoItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem1.Text = CallerVerifier.GetString2(-1144202144)
+        ToolTipItem1.LeftIndent = 6
+        ToolTipItem1.Text = resources.GetString(CallerVerifier.GetString2(-1144054522))
+        ToolTipTitleItem2.LeftIndent = 6
+        ToolTipTitleItem2.Text = CallerVerifier.GetString2(-1144202165)
+        SuperToolTip1.Items.Add(ToolTipTitleItem1)
+        SuperToolTip1.Items.Add(ToolTipItem1)
+        SuperToolTip1.Items.Add(ToolTipSeparatorItem1)
+        SuperToolTip1.Items.Add(ToolTipTitleItem2)
+        Me.RightInfoItem.SuperTip = SuperToolTip1
+        '
+        'StatusBar
+        '
+        Me.StatusBar.BarName = "Status bar"
+        Me.StatusBar.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.StatusBar.DockCol = 0
+        Me.StatusBar.DockRow = 0
+        Me.StatusBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.StatusBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.AddItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveItem), New DevExpress.XtraBars.LinkPersistInfo(Me.DeleteItem)})
+        Me.StatusBar.OptionsBar.AllowQuickCustomization = False
+        Me.StatusBar.OptionsBar.DrawDragBorder = False
+        Me.StatusBar.OptionsBar.UseWholeRow = True
+        Me.StatusBar.Text = "Status bar"
+        '
+        'AddItem
+        '
+        Me.AddItem.Caption = "Aggiungi"
+        Me.AddItem.Id = 14
+        Me.AddItem.ImageOptions.Image = ImageResources.GetBitmap303()
+        Me.AddItem.Name = "AddItem"
+        Me.AddItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem3.Text = CallerVerifier.GetString2(-1144025053)
+        ToolTipItem2.LeftIndent = 6
+        ToolTipItem2.Text = CallerVerifier.GetString2(-1144025058)
+        SuperToolTip2.Items.Add(ToolTipTitleItem3)
+        SuperToolTip2.Items.Add(ToolTipItem2)
+        Me.AddItem.SuperTip = SuperToolTip2
+        '
+        'SaveItem
+        '
+        Me.SaveItem.Caption = "Annulla lavorazione"
+        Me.SaveItem.Id = 11
+        Me.SaveItem.ImageOptions.Image = ImageResources.LoadBitmap094()
+        Me.SaveItem.Name = "SaveItem"
+        Me.SaveItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem4.Text = CallerVerifier.GetString2(-1144201947)
+        ToolTipItem3.LeftIndent = 6
+        ToolTipItem3.Text = CallerVerifier.GetString2(-1144024627)
+        SuperToolTip3.Items.Add(ToolTipTitleItem4)
+        SuperToolTip3.Items.Add(ToolTipItem3)
+        Me.SaveItem.SuperTip = SuperToolTip3
+        '
+        'DeleteItem
+        '
+        Me.DeleteItem.Caption = "Genera Ordine Lavoro"
+        Me.DeleteItem.Id = 4
+        Me.DeleteItem.ImageOptions.Image = ImageResources.BitmapResource008()
+        Me.DeleteItem.Name = "DeleteItem"
+        Me.DeleteItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem5.Text = CallerVerifier.GetString2(-1144201598)
+        ToolTipItem4.LeftIndent = 6
+        ToolTipItem4.Text = CallerVerifier.GetString2(-1144024539)
+        SuperToolTip4.Items.Add(ToolTipTitleItem5)
+        SuperToolTip4.Items.Add(ToolTipItem4)
+        Me.DeleteItem.SuperTip = SuperToolTip4
+        '
+        'TopDock
+        '
+        Me.TopDock.CausesValidation = False
+        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me.TopDock.Location = New System.Drawing.Point(0, 0)
+        Me.TopDock.Manager = Me.BarManager
+        Me.TopDock.Size = New System.Drawing.Size(462, 24)
+        '
+        'BottomDock
+        '
+        Me.BottomDock.CausesValidation = False
+        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BottomDock.Location = New System.Drawing.Point(0, 494)
+        Me.BottomDock.Manager = Me.BarManager
+        Me.BottomDock.Size = New System.Drawing.Size(462, 26)
+        '
+        'LeftDock
+        '
+        Me.LeftDock.CausesValidation = False
+        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me.LeftDock.Location = New System.Drawing.Point(0, 24)
+        Me.LeftDock.Manager = Me.BarManager
+        Me.LeftDock.Size = New System.Drawing.Size(0, 470)
+        '
+        'RightDock
+        '
+        Me.RightDock.CausesValidation = False
+        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me.RightDock.Location = New System.Drawing.Point(462, 24)
+        Me.RightDock.Manager = Me.BarManager
+        Me.RightDock.Size = New System.Drawing.Size(0, 470)
+        '
+        'FieldListItem
+        '
+        Me.FieldListItem.Caption = "Apri in modifica"
+        Me.FieldListItem.Id = 1
+        Me.FieldListItem.Name = "FieldListItem"
+        '
+        'PrintItem
+        '
+        Me.PrintItem.Caption = "Stampe"
+        Me.PrintItem.Id = 6
+        Me.PrintItem.ImageOptions.Image = ImageResources.LoadBitmap049()
+        Me.PrintItem.Name = "PrintItem"
+        Me.PrintItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        '
+        'RecordCountItem
+        '
+        Me.RecordCountItem.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.RecordCountItem.Id = 9
+        Me.RecordCountItem.ImageOptions.Image = ImageResources.GetBitmap49()
+        Me.RecordCountItem.Name = "RecordCountItem"
+        Me.RecordCountItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem6.Text = CallerVerifier.GetString2(-1144021012)
+        ToolTipItem5.Appearance.Image = ImageResources.GetBitmap48()
+        ToolTipItem5.Appearance.Options.UseImage = True
+        ToolTipItem5.ImageOptions.Image = ImageResources.GetBitmap48()
+        ToolTipItem5.LeftIndent = 6
+        ToolTipItem5.Text = resources.GetString(CallerVerifier.GetString2(-1144024187))
+        ToolTipTitleItem7.LeftIndent = 6
+        ToolTipTitleItem7.Text = CallerVerifier.GetString2(-1144021084)
+        SuperToolTip5.Items.Add(ToolTipTitleItem6)
+        SuperToolTip5.Items.Add(ToolTipItem5)
+        SuperToolTip5.Items.Add(ToolTipSeparatorItem2)
+        SuperToolTip5.Items.Add(ToolTipTitleItem7)
+        Me.RecordCountItem.SuperTip = SuperToolTip5
+        '
+        'UserInfoItem
+        '
+        Me.UserInfoItem.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.UserInfoItem.Id = 9
+        Me.UserInfoItem.ImageOptions.Image = ImageResources.GetBitmap49()
+        Me.UserInfoItem.Name = "UserInfoItem"
+        Me.UserInfoItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem8.Text = CallerVerifier.GetString2(-1144021012)
+        ToolTipItem6.Appearance.Image = ImageResources.GetBitmap48()
+        ToolTipItem6.Appearance.Options.UseImage = True
+        ToolTipItem6.ImageOptions.Image = ImageResources.GetBitmap48()
+        ToolTipItem6.LeftIndent = 6
+        ToolTipItem6.Text = resources.GetString(CallerVerifier.GetString2(-1144205946))
+        ToolTipTitleItem9.LeftIndent = 6
+        ToolTipTitleItem9.Text = CallerVerifier.GetString2(-1144021084)
+        SuperToolTip6.Items.Add(ToolTipTitleItem8)
+        SuperToolTip6.Items.Add(ToolTipItem6)
+        SuperToolTip6.Items.Add(ToolTipSeparatorItem3)
+        SuperToolTip6.Items.Add(ToolTipTitleItem9)
+        Me.UserInfoItem.SuperTip = SuperToolTip6
+        '
+        'PageInfoItem
+        '
+        Me.PageInfoItem.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.PageInfoItem.Id = 9
+        Me.PageInfoItem.ImageOptions.Image = ImageResources.GetBitmap49()
+        Me.PageInfoItem.Name = "PageInfoItem"
+        Me.PageInfoItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        ToolTipTitleItem10.Text = CallerVerifier.GetString2(-1144021012)
+        ToolTipItem7.Appearance.Image = ImageResources.GetBitmap48()
+        ToolTipItem7.Appearance.Options.UseImage = True
+        ToolTipItem7.ImageOptions.Image = ImageResources.GetBitmap48()
+        ToolTipItem7.LeftIndent = 6
+        ToolTipItem7.Text = resources.GetString(CallerVerifier.GetString2(-1144023189))
+        ToolTipTitleItem11.LeftIndent = 6
+        ToolTipTitleItem11.Text = CallerVerifier.GetString2(-1144021084)
+        SuperToolTip7.Items.Add(ToolTipTitleItem10)
+        SuperToolTip7.Items.Add(ToolTipItem7)
+        SuperToolTip7.Items.Add(ToolTipSeparatorItem4)
+        SuperToolTip7.Items.Add(ToolTipTitleItem11)
+        Me.PageInfoItem.SuperTip = SuperToolTip7
+        '
+        'GridControl
+        '
+        Me.GridControl.ContextMenuStrip = Me.GridContextMenu
+        Me.GridControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.GridControl.Location = New System.Drawing.Point(0, 24)
+        Me.GridControl.MainView = Me.GridView
+        Me.GridControl.Name = "GridControl"
+        Me.GridControl.Size = New System.Drawing.Size(462, 470)
+        Me.GridControl.TabIndex = 4
+        Me.GridControl.UseEmbeddedNavigator = True
+        Me.GridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView})
+        '
+        'GridContextMenu
+        '
+        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RefreshMenuItem, Me.DeleteMenuItem, Me.SaveMenuItem, Me.MenuSeparator, Me.SelectAllMenuItem, Me.ClearSelectionMenuItem})
+        Me.GridContextMenu.Name = "GridContextMenu"
+        Me.GridContextMenu.Size = New System.Drawing.Size(173, 120)
+        '
+        'RefreshMenuItem
+        '
+        Me.RefreshMenuItem.Image = ImageResources.GetBitmap303()
+        Me.RefreshMenuItem.Name = "RefreshMenuItem"
+        Me.RefreshMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.RefreshMenuItem.Text = "Aggiungi"
+        '
+        'DeleteMenuItem
+        '
+        Me.DeleteMenuItem.Image = ImageResources.BitmapResource008()
+        Me.DeleteMenuItem.Name = "DeleteMenuItem"
+        Me.DeleteMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.DeleteMenuItem.Text = "Genera Ordine Lavoro"
+        '
+        'SaveMenuItem
+        '
+        Me.SaveMenuItem.Image = ImageResources.LoadBitmap094()
+        Me.SaveMenuItem.Name = "SaveMenuItem"
+        Me.SaveMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.SaveMenuItem.Text = "Annulla lavorazione"
+        '
+        'MenuSeparator
+        '
+        Me.MenuSeparator.Name = "MenuSeparator"
+        Me.MenuSeparator.Size = New System.Drawing.Size(169, 6)
+        '
+        'SelectAllMenuItem
+        '
+        Me.SelectAllMenuItem.Image = ImageResources.GetBitmap085()
+        Me.SelectAllMenuItem.Name = "SelectAllMenuItem"
+        Me.SelectAllMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.SelectAllMenuItem.Text = "Seleziona Tutto"
+        '
+        'ClearSelectionMenuItem
+        '
+        Me.ClearSelectionMenuItem.Image = ImageResources.GetBitmap091()
+        Me.ClearSelectionMenuItem.Name = "ClearSelectionMenuItem"
+        Me.ClearSelectionMenuItem.Size = New System.Drawing.Size(172, 22)
+        Me.ClearSelectionMenuItem.Text = "Deseleziona Tutto"
+        '
+        'GridView
+        '
+        Me.GridView.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GridView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView.ColumnPanelRowHeight = 45
+        Me.GridView.GridControl = Me.GridControl
+        Me.GridView.Name = "GridView"
+        Me.GridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
+        Me.GridView.OptionsSelection.MultiSelect = True
+        Me.GridView.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView.OptionsView.EnableAppearanceOddRow = True
+        Me.GridView.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Bottom
+        Me.GridView.OptionsView.RowAutoHeight = True
+        Me.GridView.OptionsView.ShowGroupPanel = False
+        '
+        'RecordListForm7
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(462, 520)
+        Me.Controls.Add(Me.GridControl)
+        Me.Controls.Add(Me.LeftDock)
+        Me.Controls.Add(Me.RightDock)
+        Me.Controls.Add(Me.BottomDock)
+        Me.Controls.Add(Me.TopDock)
+        Me.Name = "RecordListForm7"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Consegne"
+        CType(Me.BarManager, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GridContextMenu.ResumeLayout(False)
+        CType(Me.GridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents BarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents MainMenuBar As DevExpress.XtraBars.Bar
+    Friend WithEvents StatusBar As DevExpress.XtraBars.Bar
+    Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RightDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents FieldListItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents DeleteItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FindItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AutoFilterItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents RecordCountItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RightInfoItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents UserInfoItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents PageInfoItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents GridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents SaveItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PrintPreviewItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearSelectionMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddItem As DevExpress.XtraBars.BarButtonItem
+End Class

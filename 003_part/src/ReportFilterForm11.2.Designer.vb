@@ -1,0 +1,4 @@
+Partial Class ReportFilterForm11
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

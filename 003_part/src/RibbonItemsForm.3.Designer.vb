@@ -1,0 +1,4 @@
+Partial Public NotInheritable Class RibbonItemsForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

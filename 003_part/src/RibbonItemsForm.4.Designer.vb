@@ -1,0 +1,4 @@
+Partial Class RibbonItemsForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

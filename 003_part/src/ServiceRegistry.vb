@@ -1,0 +1,1080 @@
+''' <summary>
+''' Holds one shared reference per screen type, each reached through its own numbered Get/Set pair.
+''' All state is Shared, so every caller in the process sees the same value, and each value lives
+''' until the application domain unloads. The class keeps no rules of its own about those values: it
+''' never creates, shows, closes or disposes anything, and never checks what it is given. Whether a
+''' stored window is still open is the caller's question to answer.
+''' </summary>
+Public NotInheritable Class ServiceRegistry
+    ''' <summary>
+    ''' Every field starts as Nothing and stays Nothing until its Set method is called, so any Get
+    ''' can return Nothing, both before first use and after a caller clears the slot. The pair
+    ''' numbers below follow the order of these declarations, from Slot01 for the first field to
+    ''' Slot116 for the last. An object stored here stays reachable, and so is not garbage
+    ''' collected, until its slot is overwritten or set to Nothing.
+    ''' </summary>
+    Private Shared _dataGridForm17 As DataGridForm17
+    Private Shared _aboutForm As AboutForm
+    Private Shared _infoDialog As InfoDialog
+    Private Shared _entryEditorForm2 As EntryEditorForm2
+    Private Shared _dataEntryForm2 As DataEntryForm2
+    Private Shared _dataEntryForm5 As DataEntryForm5
+    Private Shared _recordGridForm33 As RecordGridForm33
+    Private Shared _recordEditForm5 As RecordEditForm5
+    Private Shared _recordEditForm2 As RecordEditForm2
+    Private Shared _batchProcessForm2 As BatchProcessForm2
+    Private Shared _recordEditorForm25 As RecordEditorForm25
+    Private Shared _mainGridForm As MainGridForm
+    Private Shared _recordGridForm41 As RecordGridForm41
+    Private Shared _recordGridForm25 As RecordGridForm25
+    Private Shared _recordsForm6 As RecordsForm6
+    Private Shared _recordGridForm52 As RecordGridForm52
+    Private Shared _gridListForm As GridListForm
+    Private Shared _recordGridForm9 As RecordGridForm9
+    Private Shared _gridViewForm As GridViewForm
+    Private Shared _recordForm As RecordForm
+    Private Shared _dataGridForm25 As DataGridForm25
+    Private Shared _allocationForm3 As AllocationForm3
+    Private Shared _pricingForm As PricingForm
+    Private Shared _entryEditForm6 As EntryEditForm6
+    Private Shared _gridBrowserForm2 As GridBrowserForm2
+    Private Shared _costBreakdownForm As CostBreakdownForm
+    Private Shared _fileListForm As FileListForm
+    Private Shared _pageListForm As PageListForm
+    Private Shared _recordListForm7 As RecordListForm7
+    Private Shared _dataViewerForm As DataViewerForm
+    Private Shared _gridDataForm3 As GridDataForm3
+    Private Shared _recordListForm3 As RecordListForm3
+    Private Shared _mainForm2 As MainForm2
+    Private Shared _itemSelectionForm2 As ItemSelectionForm2
+    Private Shared _recordGridForm60 As RecordGridForm60
+    Private Shared _rowEditorForm2 As RowEditorForm2
+    Private Shared _recordGridForm7 As RecordGridForm7
+    Private Shared _itemGridForm4 As ItemGridForm4
+    Private Shared _itemSelectionForm As ItemSelectionForm
+    Private Shared _component40 As Component40
+    Private Shared _recordsForm2 As RecordsForm2
+    Private Shared _recordGridForm32 As RecordGridForm32
+    Private Shared _recordEditorForm18 As RecordEditorForm18
+    Private Shared _callerIdForm As CallerIdForm
+    Private Shared _itemEditForm As ItemEditForm
+    Private Shared _pageEditorForm As PageEditorForm
+    Private Shared _recordDetailForm2 As RecordDetailForm2
+    Private Shared _recordGridForm55 As RecordGridForm55
+    Private Shared _recordEditForm10 As RecordEditForm10
+    Private Shared _dataBrowserForm2 As DataBrowserForm2
+    Private Shared _gridEditorForm18 As GridEditorForm18
+    Private Shared _dataImportForm As DataImportForm
+    Private Shared _printSelectionForm As PrintSelectionForm
+    Private Shared _attributeGroupForm As AttributeGroupForm
+    Private Shared _recordGridForm28 As RecordGridForm28
+    Private Shared _dataGridForm30 As DataGridForm30
+    Private Shared _lookupGridForm As LookupGridForm
+    Private Shared _recordsForm10 As RecordsForm10
+    Private Shared _recordListForm19 As RecordListForm19
+    Private Shared _manufacturerGridForm As ManufacturerGridForm
+    Private Shared _gridEditorForm15 As GridEditorForm15
+    Private Shared _gridForm4 As GridForm4
+    Private Shared _weightClassForm As WeightClassForm
+    Private Shared _recordGridForm40 As RecordGridForm40
+    Private Shared _lengthClassForm As LengthClassForm
+    Private Shared _recordEditorForm10 As RecordEditorForm10
+    Private Shared _mainForm4 As MainForm4
+    Private Shared _gridForm2 As GridForm2
+    Private Shared _customerForm As CustomerForm
+    Private Shared _ordersForm As OrdersForm
+    Private Shared _selectionForm4 As SelectionForm4
+    Private Shared _recordGridForm54 As RecordGridForm54
+    Private Shared _recordGridForm11 As RecordGridForm11
+    Private Shared _documentEditorForm As DocumentEditorForm
+    Private Shared _dataSearchForm As DataSearchForm
+    Private Shared _component76 As Component76
+    Private Shared _recordEditorForm15 As RecordEditorForm15
+    Private Shared _mainForm5 As MainForm5
+    Private Shared _mainForm11 As MainForm11
+    Private Shared _recordEditorForm24 As RecordEditorForm24
+    Private Shared _recordForm3 As RecordForm3
+    Private Shared _dataBrowserForm As DataBrowserForm
+    Private Shared _dataGridForm24 As DataGridForm24
+    Private Shared _recordGridForm61 As RecordGridForm61
+    Private Shared _recordGridForm51 As RecordGridForm51
+    Private Shared _recordsForm9 As RecordsForm9
+    Private Shared _dataGridForm12 As DataGridForm12
+    Private Shared _dataEntryForm6 As DataEntryForm6
+    Private Shared _numberEntryForm As NumberEntryForm
+    Private Shared _entryEditorForm3 As EntryEditorForm3
+    Private Shared _dataGridForm3 As DataGridForm3
+    Private Shared _recordGridForm26 As RecordGridForm26
+    Private Shared _recordEditForm8 As RecordEditForm8
+    Private Shared _configurationEditForm As ConfigurationEditForm
+    Private Shared _entryListForm As EntryListForm
+    Private Shared _itemEditForm4 As ItemEditForm4
+    Private Shared _dataGridForm19 As DataGridForm19
+    Private Shared _recordSelectionForm As RecordSelectionForm
+    Private Shared _entryEditorForm As EntryEditorForm
+    Private Shared _treeRecordForm As TreeRecordForm
+    Private Shared _gridBrowserForm4 As GridBrowserForm4
+    Private Shared _recordEditorForm9 As RecordEditorForm9
+    Private Shared _itemPickerForm4 As ItemPickerForm4
+    Private Shared _selectionGridForm2 As SelectionGridForm2
+    Private Shared _recordGridForm29 As RecordGridForm29
+    Private Shared _dataEntryForm4 As DataEntryForm4
+    Private Shared _batchFilterForm As BatchFilterForm
+    Private Shared _gridDataForm5 As GridDataForm5
+    Private Shared _dateRangeForm4 As DateRangeForm4
+    Private Shared _filterForm As FilterForm
+    Private Shared _gridDataForm7 As GridDataForm7
+    Private Shared _mainForm As MainForm
+    Private Shared _transactionReportForm As TransactionReportForm
+    Private Shared _progressForm2 As ProgressForm2
+    Private Shared _gridEditorForm9 As GridEditorForm9
+    Private Shared _textReplaceForm As TextReplaceForm
+
+
+    ''' <summary>
+    ''' Returns whatever was last stored, with no check on it. A window closed after it was stored
+    ''' is still returned, so a caller that wants to reuse it should first test for Nothing and, for
+    ''' a Windows Forms Form, that IsDisposed is False. There is no locking. Reading or writing one
+    ''' reference is atomic in .NET, so a reader never sees half a value. A Get, a test for Nothing,
+    ''' creating an instance, and then a Set are separate steps, so two callers running that
+    ''' sequence at once could each create an instance. Keep that sequence on one thread.
+    ''' </summary>
+    Public Shared Function GetSlot01() As DataGridForm17
+        Return ServiceRegistry._dataGridForm17
+    End Function
+    ''' <summary>
+    ''' Only assigns. The previous value is neither closed nor disposed, so a caller replacing an
+    ''' open window should deal with the old one first, or it stays on screen with no reference left
+    ''' here. Passing Nothing clears the slot. Passing the instance already stored changes nothing.
+    ''' </summary>
+    Public Shared Sub SetSlot01(ByVal value As DataGridForm17)
+        ServiceRegistry._dataGridForm17 = value
+    End Sub
+
+
+    Public Shared Function GetSlot02() As AboutForm
+        Return ServiceRegistry._aboutForm
+    End Function
+    Public Shared Sub SetSlot02(ByVal value As AboutForm)
+        ServiceRegistry._aboutForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot03() As InfoDialog
+        Return ServiceRegistry._infoDialog
+    End Function
+    Public Shared Sub SetSlot03(ByVal value As InfoDialog)
+        ServiceRegistry._infoDialog = value
+    End Sub
+
+
+    Public Shared Function GetSlot04() As EntryEditorForm2
+        Return ServiceRegistry._entryEditorForm2
+    End Function
+    Public Shared Sub SetSlot04(ByVal value As EntryEditorForm2)
+        ServiceRegistry._entryEditorForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot05() As DataEntryForm2
+        Return ServiceRegistry._dataEntryForm2
+    End Function
+    Public Shared Sub SetSlot05(ByVal value As DataEntryForm2)
+        ServiceRegistry._dataEntryForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot06() As DataEntryForm5
+        Return ServiceRegistry._dataEntryForm5
+    End Function
+    Public Shared Sub SetSlot06(ByVal value As DataEntryForm5)
+        ServiceRegistry._dataEntryForm5 = value
+    End Sub
+
+
+    Public Shared Function GetSlot07() As RecordGridForm33
+        Return ServiceRegistry._recordGridForm33
+    End Function
+    Public Shared Sub SetSlot07(ByVal value As RecordGridForm33)
+        ServiceRegistry._recordGridForm33 = value
+    End Sub
+
+
+    Public Shared Function GetSlot08() As RecordEditForm5
+        Return ServiceRegistry._recordEditForm5
+    End Function
+    Public Shared Sub SetSlot08(ByVal value As RecordEditForm5)
+        ServiceRegistry._recordEditForm5 = value
+    End Sub
+
+
+    Public Shared Function GetSlot09() As RecordEditForm2
+        Return ServiceRegistry._recordEditForm2
+    End Function
+    Public Shared Sub SetSlot09(ByVal value As RecordEditForm2)
+        ServiceRegistry._recordEditForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot10() As BatchProcessForm2
+        Return ServiceRegistry._batchProcessForm2
+    End Function
+    Public Shared Sub SetSlot10(ByVal value As BatchProcessForm2)
+        ServiceRegistry._batchProcessForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot11() As RecordEditorForm25
+        Return ServiceRegistry._recordEditorForm25
+    End Function
+    Public Shared Sub SetSlot11(ByVal value As RecordEditorForm25)
+        ServiceRegistry._recordEditorForm25 = value
+    End Sub
+
+
+    Public Shared Function GetSlot12() As MainGridForm
+        Return ServiceRegistry._mainGridForm
+    End Function
+    Public Shared Sub SetSlot12(ByVal value As MainGridForm)
+        ServiceRegistry._mainGridForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot13() As RecordGridForm41
+        Return ServiceRegistry._recordGridForm41
+    End Function
+    Public Shared Sub SetSlot13(ByVal value As RecordGridForm41)
+        ServiceRegistry._recordGridForm41 = value
+    End Sub
+
+
+    Public Shared Function GetSlot14() As RecordGridForm25
+        Return ServiceRegistry._recordGridForm25
+    End Function
+    Public Shared Sub SetSlot14(ByVal value As RecordGridForm25)
+        ServiceRegistry._recordGridForm25 = value
+    End Sub
+
+
+    Public Shared Function GetSlot15() As RecordsForm6
+        Return ServiceRegistry._recordsForm6
+    End Function
+    Public Shared Sub SetSlot15(ByVal value As RecordsForm6)
+        ServiceRegistry._recordsForm6 = value
+    End Sub
+
+
+    Public Shared Function GetSlot16() As RecordGridForm52
+        Return ServiceRegistry._recordGridForm52
+    End Function
+    Public Shared Sub SetSlot16(ByVal value As RecordGridForm52)
+        ServiceRegistry._recordGridForm52 = value
+    End Sub
+
+
+    Public Shared Function GetSlot17() As GridListForm
+        Return ServiceRegistry._gridListForm
+    End Function
+    Public Shared Sub SetSlot17(ByVal value As GridListForm)
+        ServiceRegistry._gridListForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot18() As RecordGridForm9
+        Return ServiceRegistry._recordGridForm9
+    End Function
+    Public Shared Sub SetSlot18(ByVal value As RecordGridForm9)
+        ServiceRegistry._recordGridForm9 = value
+    End Sub
+
+
+    Public Shared Function GetSlot19() As GridViewForm
+        Return ServiceRegistry._gridViewForm
+    End Function
+    Public Shared Sub SetSlot19(ByVal value As GridViewForm)
+        ServiceRegistry._gridViewForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot20() As RecordForm
+        Return ServiceRegistry._recordForm
+    End Function
+    Public Shared Sub SetSlot20(ByVal value As RecordForm)
+        ServiceRegistry._recordForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot21() As DataGridForm25
+        Return ServiceRegistry._dataGridForm25
+    End Function
+    Public Shared Sub SetSlot21(ByVal value As DataGridForm25)
+        ServiceRegistry._dataGridForm25 = value
+    End Sub
+
+
+    Public Shared Function GetSlot22() As AllocationForm3
+        Return ServiceRegistry._allocationForm3
+    End Function
+    Public Shared Sub SetSlot22(ByVal value As AllocationForm3)
+        ServiceRegistry._allocationForm3 = value
+    End Sub
+
+
+    Public Shared Function GetSlot23() As PricingForm
+        Return ServiceRegistry._pricingForm
+    End Function
+    Public Shared Sub SetSlot23(ByVal value As PricingForm)
+        ServiceRegistry._pricingForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot24() As EntryEditForm6
+        Return ServiceRegistry._entryEditForm6
+    End Function
+    Public Shared Sub SetSlot24(ByVal value As EntryEditForm6)
+        ServiceRegistry._entryEditForm6 = value
+    End Sub
+
+
+    Public Shared Function GetSlot25() As GridBrowserForm2
+        Return ServiceRegistry._gridBrowserForm2
+    End Function
+    Public Shared Sub SetSlot25(ByVal value As GridBrowserForm2)
+        ServiceRegistry._gridBrowserForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot26() As CostBreakdownForm
+        Return ServiceRegistry._costBreakdownForm
+    End Function
+    Public Shared Sub SetSlot26(ByVal value As CostBreakdownForm)
+        ServiceRegistry._costBreakdownForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot27() As FileListForm
+        Return ServiceRegistry._fileListForm
+    End Function
+    Public Shared Sub SetSlot27(ByVal value As FileListForm)
+        ServiceRegistry._fileListForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot28() As PageListForm
+        Return ServiceRegistry._pageListForm
+    End Function
+    Public Shared Sub SetSlot28(ByVal value As PageListForm)
+        ServiceRegistry._pageListForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot29() As RecordListForm7
+        Return ServiceRegistry._recordListForm7
+    End Function
+    Public Shared Sub SetSlot29(ByVal value As RecordListForm7)
+        ServiceRegistry._recordListForm7 = value
+    End Sub
+
+
+    Public Shared Function GetSlot30() As DataViewerForm
+        Return ServiceRegistry._dataViewerForm
+    End Function
+    Public Shared Sub SetSlot30(ByVal value As DataViewerForm)
+        ServiceRegistry._dataViewerForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot31() As GridDataForm3
+        Return ServiceRegistry._gridDataForm3
+    End Function
+    Public Shared Sub SetSlot31(ByVal value As GridDataForm3)
+        ServiceRegistry._gridDataForm3 = value
+    End Sub
+
+
+    Public Shared Function GetSlot32() As RecordListForm3
+        Return ServiceRegistry._recordListForm3
+    End Function
+    Public Shared Sub SetSlot32(ByVal value As RecordListForm3)
+        ServiceRegistry._recordListForm3 = value
+    End Sub
+
+
+    Public Shared Function GetSlot33() As MainForm2
+        Return ServiceRegistry._mainForm2
+    End Function
+    Public Shared Sub SetSlot33(ByVal value As MainForm2)
+        ServiceRegistry._mainForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot34() As ItemSelectionForm2
+        Return ServiceRegistry._itemSelectionForm2
+    End Function
+    Public Shared Sub SetSlot34(ByVal value As ItemSelectionForm2)
+        ServiceRegistry._itemSelectionForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot35() As RecordGridForm60
+        Return ServiceRegistry._recordGridForm60
+    End Function
+    Public Shared Sub SetSlot35(ByVal value As RecordGridForm60)
+        ServiceRegistry._recordGridForm60 = value
+    End Sub
+
+
+    Public Shared Function GetSlot36() As RowEditorForm2
+        Return ServiceRegistry._rowEditorForm2
+    End Function
+    Public Shared Sub SetSlot36(ByVal value As RowEditorForm2)
+        ServiceRegistry._rowEditorForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot37() As RecordGridForm7
+        Return ServiceRegistry._recordGridForm7
+    End Function
+    Public Shared Sub SetSlot37(ByVal value As RecordGridForm7)
+        ServiceRegistry._recordGridForm7 = value
+    End Sub
+
+
+    Public Shared Function GetSlot38() As ItemGridForm4
+        Return ServiceRegistry._itemGridForm4
+    End Function
+    Public Shared Sub SetSlot38(ByVal value As ItemGridForm4)
+        ServiceRegistry._itemGridForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot39() As ItemSelectionForm
+        Return ServiceRegistry._itemSelectionForm
+    End Function
+    Public Shared Sub SetSlot39(ByVal value As ItemSelectionForm)
+        ServiceRegistry._itemSelectionForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot40() As Component40
+        Return ServiceRegistry._component40
+    End Function
+    Public Shared Sub SetSlot40(ByVal value As Component40)
+        ServiceRegistry._component40 = value
+    End Sub
+
+
+    Public Shared Function GetSlot41() As RecordsForm2
+        Return ServiceRegistry._recordsForm2
+    End Function
+    Public Shared Sub SetSlot41(ByVal value As RecordsForm2)
+        ServiceRegistry._recordsForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot42() As RecordGridForm32
+        Return ServiceRegistry._recordGridForm32
+    End Function
+    Public Shared Sub SetSlot42(ByVal value As RecordGridForm32)
+        ServiceRegistry._recordGridForm32 = value
+    End Sub
+
+
+    Public Shared Function GetSlot43() As RecordEditorForm18
+        Return ServiceRegistry._recordEditorForm18
+    End Function
+    Public Shared Sub SetSlot43(ByVal value As RecordEditorForm18)
+        ServiceRegistry._recordEditorForm18 = value
+    End Sub
+
+
+    Public Shared Function GetSlot44() As CallerIdForm
+        Return ServiceRegistry._callerIdForm
+    End Function
+    Public Shared Sub SetSlot44(ByVal value As CallerIdForm)
+        ServiceRegistry._callerIdForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot45() As ItemEditForm
+        Return ServiceRegistry._itemEditForm
+    End Function
+    Public Shared Sub SetSlot45(ByVal value As ItemEditForm)
+        ServiceRegistry._itemEditForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot46() As PageEditorForm
+        Return ServiceRegistry._pageEditorForm
+    End Function
+    Public Shared Sub SetSlot46(ByVal value As PageEditorForm)
+        ServiceRegistry._pageEditorForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot47() As RecordDetailForm2
+        Return ServiceRegistry._recordDetailForm2
+    End Function
+    Public Shared Sub SetSlot47(ByVal value As RecordDetailForm2)
+        ServiceRegistry._recordDetailForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot48() As RecordGridForm55
+        Return ServiceRegistry._recordGridForm55
+    End Function
+    Public Shared Sub SetSlot48(ByVal value As RecordGridForm55)
+        ServiceRegistry._recordGridForm55 = value
+    End Sub
+
+
+    Public Shared Function GetSlot49() As RecordEditForm10
+        Return ServiceRegistry._recordEditForm10
+    End Function
+    Public Shared Sub SetSlot49(ByVal value As RecordEditForm10)
+        ServiceRegistry._recordEditForm10 = value
+    End Sub
+
+
+    Public Shared Function GetSlot50() As DataBrowserForm2
+        Return ServiceRegistry._dataBrowserForm2
+    End Function
+    Public Shared Sub SetSlot50(ByVal value As DataBrowserForm2)
+        ServiceRegistry._dataBrowserForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot51() As GridEditorForm18
+        Return ServiceRegistry._gridEditorForm18
+    End Function
+    Public Shared Sub SetSlot51(ByVal value As GridEditorForm18)
+        ServiceRegistry._gridEditorForm18 = value
+    End Sub
+
+
+    Public Shared Function GetSlot52() As DataImportForm
+        Return ServiceRegistry._dataImportForm
+    End Function
+    Public Shared Sub SetSlot52(ByVal value As DataImportForm)
+        ServiceRegistry._dataImportForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot53() As PrintSelectionForm
+        Return ServiceRegistry._printSelectionForm
+    End Function
+    Public Shared Sub SetSlot53(ByVal value As PrintSelectionForm)
+        ServiceRegistry._printSelectionForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot54() As AttributeGroupForm
+        Return ServiceRegistry._attributeGroupForm
+    End Function
+    Public Shared Sub SetSlot54(ByVal value As AttributeGroupForm)
+        ServiceRegistry._attributeGroupForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot55() As RecordGridForm28
+        Return ServiceRegistry._recordGridForm28
+    End Function
+    Public Shared Sub SetSlot55(ByVal value As RecordGridForm28)
+        ServiceRegistry._recordGridForm28 = value
+    End Sub
+
+
+    Public Shared Function GetSlot56() As DataGridForm30
+        Return ServiceRegistry._dataGridForm30
+    End Function
+    Public Shared Sub SetSlot56(ByVal value As DataGridForm30)
+        ServiceRegistry._dataGridForm30 = value
+    End Sub
+
+
+    Public Shared Function GetSlot57() As LookupGridForm
+        Return ServiceRegistry._lookupGridForm
+    End Function
+    Public Shared Sub SetSlot57(ByVal value As LookupGridForm)
+        ServiceRegistry._lookupGridForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot58() As RecordsForm10
+        Return ServiceRegistry._recordsForm10
+    End Function
+    Public Shared Sub SetSlot58(ByVal value As RecordsForm10)
+        ServiceRegistry._recordsForm10 = value
+    End Sub
+
+
+    Public Shared Function GetSlot59() As RecordListForm19
+        Return ServiceRegistry._recordListForm19
+    End Function
+    Public Shared Sub SetSlot59(ByVal value As RecordListForm19)
+        ServiceRegistry._recordListForm19 = value
+    End Sub
+
+
+    Public Shared Function GetSlot60() As ManufacturerGridForm
+        Return ServiceRegistry._manufacturerGridForm
+    End Function
+    Public Shared Sub SetSlot60(ByVal value As ManufacturerGridForm)
+        ServiceRegistry._manufacturerGridForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot61() As GridEditorForm15
+        Return ServiceRegistry._gridEditorForm15
+    End Function
+    Public Shared Sub SetSlot61(ByVal value As GridEditorForm15)
+        ServiceRegistry._gridEditorForm15 = value
+    End Sub
+
+
+    Public Shared Function GetSlot62() As GridForm4
+        Return ServiceRegistry._gridForm4
+    End Function
+    Public Shared Sub SetSlot62(ByVal value As GridForm4)
+        ServiceRegistry._gridForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot63() As WeightClassForm
+        Return ServiceRegistry._weightClassForm
+    End Function
+    Public Shared Sub SetSlot63(ByVal value As WeightClassForm)
+        ServiceRegistry._weightClassForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot64() As RecordGridForm40
+        Return ServiceRegistry._recordGridForm40
+    End Function
+    Public Shared Sub SetSlot64(ByVal value As RecordGridForm40)
+        ServiceRegistry._recordGridForm40 = value
+    End Sub
+
+
+    Public Shared Function GetSlot65() As LengthClassForm
+        Return ServiceRegistry._lengthClassForm
+    End Function
+    Public Shared Sub SetSlot65(ByVal value As LengthClassForm)
+        ServiceRegistry._lengthClassForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot66() As RecordEditorForm10
+        Return ServiceRegistry._recordEditorForm10
+    End Function
+    Public Shared Sub SetSlot66(ByVal value As RecordEditorForm10)
+        ServiceRegistry._recordEditorForm10 = value
+    End Sub
+
+
+    Public Shared Function GetSlot67() As MainForm4
+        Return ServiceRegistry._mainForm4
+    End Function
+    Public Shared Sub SetSlot67(ByVal value As MainForm4)
+        ServiceRegistry._mainForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot68() As GridForm2
+        Return ServiceRegistry._gridForm2
+    End Function
+    Public Shared Sub SetSlot68(ByVal value As GridForm2)
+        ServiceRegistry._gridForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot69() As CustomerForm
+        Return ServiceRegistry._customerForm
+    End Function
+    Public Shared Sub SetSlot69(ByVal value As CustomerForm)
+        ServiceRegistry._customerForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot70() As OrdersForm
+        Return ServiceRegistry._ordersForm
+    End Function
+    Public Shared Sub SetSlot70(ByVal value As OrdersForm)
+        ServiceRegistry._ordersForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot71() As SelectionForm4
+        Return ServiceRegistry._selectionForm4
+    End Function
+    Public Shared Sub SetSlot71(ByVal value As SelectionForm4)
+        ServiceRegistry._selectionForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot72() As RecordGridForm54
+        Return ServiceRegistry._recordGridForm54
+    End Function
+    Public Shared Sub SetSlot72(ByVal value As RecordGridForm54)
+        ServiceRegistry._recordGridForm54 = value
+    End Sub
+
+
+    Public Shared Function GetSlot73() As RecordGridForm11
+        Return ServiceRegistry._recordGridForm11
+    End Function
+    Public Shared Sub SetSlot73(ByVal value As RecordGridForm11)
+        ServiceRegistry._recordGridForm11 = value
+    End Sub
+
+
+    Public Shared Function GetSlot74() As DocumentEditorForm
+        Return ServiceRegistry._documentEditorForm
+    End Function
+    Public Shared Sub SetSlot74(ByVal value As DocumentEditorForm)
+        ServiceRegistry._documentEditorForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot75() As DataSearchForm
+        Return ServiceRegistry._dataSearchForm
+    End Function
+    Public Shared Sub SetSlot75(ByVal value As DataSearchForm)
+        ServiceRegistry._dataSearchForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot76() As Component76
+        Return ServiceRegistry._component76
+    End Function
+    Public Shared Sub SetSlot76(ByVal value As Component76)
+        ServiceRegistry._component76 = value
+    End Sub
+
+
+    Public Shared Function GetSlot77() As RecordEditorForm15
+        Return ServiceRegistry._recordEditorForm15
+    End Function
+    Public Shared Sub SetSlot77(ByVal value As RecordEditorForm15)
+        ServiceRegistry._recordEditorForm15 = value
+    End Sub
+
+
+    Public Shared Function GetSlot78() As MainForm5
+        Return ServiceRegistry._mainForm5
+    End Function
+    Public Shared Sub SetSlot78(ByVal value As MainForm5)
+        ServiceRegistry._mainForm5 = value
+    End Sub
+
+
+    Public Shared Function GetSlot79() As MainForm11
+        Return ServiceRegistry._mainForm11
+    End Function
+    Public Shared Sub SetSlot79(ByVal value As MainForm11)
+        ServiceRegistry._mainForm11 = value
+    End Sub
+
+
+    Public Shared Function GetSlot80() As RecordEditorForm24
+        Return ServiceRegistry._recordEditorForm24
+    End Function
+    Public Shared Sub SetSlot80(ByVal value As RecordEditorForm24)
+        ServiceRegistry._recordEditorForm24 = value
+    End Sub
+
+
+    Public Shared Function GetSlot81() As RecordForm3
+        Return ServiceRegistry._recordForm3
+    End Function
+    Public Shared Sub SetSlot81(ByVal value As RecordForm3)
+        ServiceRegistry._recordForm3 = value
+    End Sub
+
+
+    Public Shared Function GetSlot82() As DataBrowserForm
+        Return ServiceRegistry._dataBrowserForm
+    End Function
+    Public Shared Sub SetSlot82(ByVal value As DataBrowserForm)
+        ServiceRegistry._dataBrowserForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot83() As DataGridForm24
+        Return ServiceRegistry._dataGridForm24
+    End Function
+    Public Shared Sub SetSlot83(ByVal value As DataGridForm24)
+        ServiceRegistry._dataGridForm24 = value
+    End Sub
+
+
+    Public Shared Function GetSlot84() As RecordGridForm61
+        Return ServiceRegistry._recordGridForm61
+    End Function
+    Public Shared Sub SetSlot84(ByVal value As RecordGridForm61)
+        ServiceRegistry._recordGridForm61 = value
+    End Sub
+
+
+    Public Shared Function GetSlot85() As RecordGridForm51
+        Return ServiceRegistry._recordGridForm51
+    End Function
+    Public Shared Sub SetSlot85(ByVal value As RecordGridForm51)
+        ServiceRegistry._recordGridForm51 = value
+    End Sub
+
+
+    Public Shared Function GetSlot86() As RecordsForm9
+        Return ServiceRegistry._recordsForm9
+    End Function
+    Public Shared Sub SetSlot86(ByVal value As RecordsForm9)
+        ServiceRegistry._recordsForm9 = value
+    End Sub
+
+
+    Public Shared Function GetSlot87() As DataGridForm12
+        Return ServiceRegistry._dataGridForm12
+    End Function
+    Public Shared Sub SetSlot87(ByVal value As DataGridForm12)
+        ServiceRegistry._dataGridForm12 = value
+    End Sub
+
+
+    Public Shared Function GetSlot88() As DataEntryForm6
+        Return ServiceRegistry._dataEntryForm6
+    End Function
+    Public Shared Sub SetSlot88(ByVal value As DataEntryForm6)
+        ServiceRegistry._dataEntryForm6 = value
+    End Sub
+
+
+    Public Shared Function GetSlot89() As NumberEntryForm
+        Return ServiceRegistry._numberEntryForm
+    End Function
+    Public Shared Sub SetSlot89(ByVal value As NumberEntryForm)
+        ServiceRegistry._numberEntryForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot90() As EntryEditorForm3
+        Return ServiceRegistry._entryEditorForm3
+    End Function
+    Public Shared Sub SetSlot90(ByVal value As EntryEditorForm3)
+        ServiceRegistry._entryEditorForm3 = value
+    End Sub
+
+
+    Public Shared Function GetSlot91() As DataGridForm3
+        Return ServiceRegistry._dataGridForm3
+    End Function
+    Public Shared Sub SetSlot91(ByVal value As DataGridForm3)
+        ServiceRegistry._dataGridForm3 = value
+    End Sub
+
+
+    Public Shared Function GetSlot92() As RecordGridForm26
+        Return ServiceRegistry._recordGridForm26
+    End Function
+    Public Shared Sub SetSlot92(ByVal value As RecordGridForm26)
+        ServiceRegistry._recordGridForm26 = value
+    End Sub
+
+
+    Public Shared Function GetSlot93() As RecordEditForm8
+        Return ServiceRegistry._recordEditForm8
+    End Function
+    Public Shared Sub SetSlot93(ByVal value As RecordEditForm8)
+        ServiceRegistry._recordEditForm8 = value
+    End Sub
+
+
+    Public Shared Function GetSlot94() As ConfigurationEditForm
+        Return ServiceRegistry._configurationEditForm
+    End Function
+    Public Shared Sub SetSlot94(ByVal value As ConfigurationEditForm)
+        ServiceRegistry._configurationEditForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot95() As EntryListForm
+        Return ServiceRegistry._entryListForm
+    End Function
+    Public Shared Sub SetSlot95(ByVal value As EntryListForm)
+        ServiceRegistry._entryListForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot96() As ItemEditForm4
+        Return ServiceRegistry._itemEditForm4
+    End Function
+    Public Shared Sub SetSlot96(ByVal value As ItemEditForm4)
+        ServiceRegistry._itemEditForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot97() As DataGridForm19
+        Return ServiceRegistry._dataGridForm19
+    End Function
+    Public Shared Sub SetSlot97(ByVal value As DataGridForm19)
+        ServiceRegistry._dataGridForm19 = value
+    End Sub
+
+
+    Public Shared Function GetSlot98() As RecordSelectionForm
+        Return ServiceRegistry._recordSelectionForm
+    End Function
+    Public Shared Sub SetSlot98(ByVal value As RecordSelectionForm)
+        ServiceRegistry._recordSelectionForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot99() As EntryEditorForm
+        Return ServiceRegistry._entryEditorForm
+    End Function
+    Public Shared Sub SetSlot99(ByVal value As EntryEditorForm)
+        ServiceRegistry._entryEditorForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot100() As TreeRecordForm
+        Return ServiceRegistry._treeRecordForm
+    End Function
+    Public Shared Sub SetSlot100(ByVal value As TreeRecordForm)
+        ServiceRegistry._treeRecordForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot101() As GridBrowserForm4
+        Return ServiceRegistry._gridBrowserForm4
+    End Function
+    Public Shared Sub SetSlot101(ByVal value As GridBrowserForm4)
+        ServiceRegistry._gridBrowserForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot102() As RecordEditorForm9
+        Return ServiceRegistry._recordEditorForm9
+    End Function
+    Public Shared Sub SetSlot102(ByVal value As RecordEditorForm9)
+        ServiceRegistry._recordEditorForm9 = value
+    End Sub
+
+
+    Public Shared Function GetSlot103() As ItemPickerForm4
+        Return ServiceRegistry._itemPickerForm4
+    End Function
+    Public Shared Sub SetSlot103(ByVal value As ItemPickerForm4)
+        ServiceRegistry._itemPickerForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot104() As SelectionGridForm2
+        Return ServiceRegistry._selectionGridForm2
+    End Function
+    Public Shared Sub SetSlot104(ByVal value As SelectionGridForm2)
+        ServiceRegistry._selectionGridForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot105() As RecordGridForm29
+        Return ServiceRegistry._recordGridForm29
+    End Function
+    Public Shared Sub SetSlot105(ByVal value As RecordGridForm29)
+        ServiceRegistry._recordGridForm29 = value
+    End Sub
+
+
+    Public Shared Function GetSlot106() As DataEntryForm4
+        Return ServiceRegistry._dataEntryForm4
+    End Function
+    Public Shared Sub SetSlot106(ByVal value As DataEntryForm4)
+        ServiceRegistry._dataEntryForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot107() As BatchFilterForm
+        Return ServiceRegistry._batchFilterForm
+    End Function
+    Public Shared Sub SetSlot107(ByVal value As BatchFilterForm)
+        ServiceRegistry._batchFilterForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot108() As GridDataForm5
+        Return ServiceRegistry._gridDataForm5
+    End Function
+    Public Shared Sub SetSlot108(ByVal value As GridDataForm5)
+        ServiceRegistry._gridDataForm5 = value
+    End Sub
+
+
+    Public Shared Function GetSlot109() As DateRangeForm4
+        Return ServiceRegistry._dateRangeForm4
+    End Function
+    Public Shared Sub SetSlot109(ByVal value As DateRangeForm4)
+        ServiceRegistry._dateRangeForm4 = value
+    End Sub
+
+
+    Public Shared Function GetSlot110() As FilterForm
+        Return ServiceRegistry._filterForm
+    End Function
+    Public Shared Sub SetSlot110(ByVal value As FilterForm)
+        ServiceRegistry._filterForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot111() As GridDataForm7
+        Return ServiceRegistry._gridDataForm7
+    End Function
+    Public Shared Sub SetSlot111(ByVal value As GridDataForm7)
+        ServiceRegistry._gridDataForm7 = value
+    End Sub
+
+
+    Public Shared Function GetSlot112() As MainForm
+        Return ServiceRegistry._mainForm
+    End Function
+    Public Shared Sub SetSlot112(ByVal value As MainForm)
+        ServiceRegistry._mainForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot113() As TransactionReportForm
+        Return ServiceRegistry._transactionReportForm
+    End Function
+    Public Shared Sub SetSlot113(ByVal value As TransactionReportForm)
+        ServiceRegistry._transactionReportForm = value
+    End Sub
+
+
+    Public Shared Function GetSlot114() As ProgressForm2
+        Return ServiceRegistry._progressForm2
+    End Function
+    Public Shared Sub SetSlot114(ByVal value As ProgressForm2)
+        ServiceRegistry._progressForm2 = value
+    End Sub
+
+
+    Public Shared Function GetSlot115() As GridEditorForm9
+        Return ServiceRegistry._gridEditorForm9
+    End Function
+    Public Shared Sub SetSlot115(ByVal value As GridEditorForm9)
+        ServiceRegistry._gridEditorForm9 = value
+    End Sub
+
+
+    ''' <summary>
+    ''' This is the last pair. A new screen takes a new field above and the next pair number, 117.
+    ''' Only numbers below 10 carry a leading zero, so these names do not sort in numeric order:
+    ''' GetSlot100 sorts before GetSlot11, and GetSlot116 before GetSlot12. Go by the declared type,
+    ''' not the position of a name in a member list.
+    ''' </summary>
+    Public Shared Function GetSlot116() As TextReplaceForm
+        Return ServiceRegistry._textReplaceForm
+    End Function
+    Public Shared Sub SetSlot116(ByVal value As TextReplaceForm)
+        ServiceRegistry._textReplaceForm = value
+    End Sub
+
+End Class

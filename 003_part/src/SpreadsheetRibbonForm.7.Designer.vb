@@ -1,0 +1,4 @@
+Partial Public NotInheritable Class SpreadsheetRibbonForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
