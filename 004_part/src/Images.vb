@@ -1,0 +1,20 @@
+''' <summary>
+''' The button images, whose pictures are not in the source: blank placeholders of the buttons' icon size.
+''' </summary>
+Friend Module Images
+    Private Function Blank() As Image
+        Return New Bitmap(16, 16)
+    End Function
+
+    Public Function ak() As Image
+        Return Blank()
+    End Function
+
+    Public Function fi() As Image
+        Return Blank()
+    End Function
+
+    Public Function al() As Image
+        Return Blank()
+    End Function
+End Module
