@@ -19,3 +19,9 @@ namespace DevExpress.XtraEditors.Repository
         public virtual void EndInit() { }
     }
 }
+
+namespace DevExpress.XtraWaitForm
+{
+    // The base of the program's own wait form (passed to SplashScreenManager.ShowForm).
+    public partial class WaitForm : DevExpress.XtraEditors.XtraForm { }
+}
