@@ -230,9 +230,9 @@ Partial Public NotInheritable Class BatchSaveForm
 
             Else
 
-                Dim sqlCon As New System.Data.OleDb.OleDbConnection(DataAccess2.ConnectionString)
-                Dim sqlcmd As New System.Data.OleDb.OleDbCommand
-                Dim sqlTrans As System.Data.OleDb.OleDbTransaction
+                Dim sqlCon As New OleDbConnection(DataAccess2.ConnectionString)
+                Dim sqlcmd As New OleDbCommand
+                Dim sqlTrans As OleDb.OleDbTransaction
                 If sqlCon.State = ConnectionState.Closed Then sqlCon.Open()
                 sqlTrans = sqlCon.BeginTransaction
                 sqlcmd.Connection = sqlCon

@@ -350,7 +350,7 @@ Partial Public NotInheritable Class DataEntryForm2
                     da = Nothing
                 Else
                     ' using ole db
-                    Dim da As System.Data.OleDb.OleDbDataReader
+                    Dim da As OleDb.OleDbDataReader
                     da = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                     ' The first row only is read here too; with no rows the fields are left
                     ' unchanged.

@@ -322,7 +322,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 End If
                 dr.Close()
             Else
-                Dim dr As System.Data.OleDb.OleDbDataReader
+                Dim dr As OleDb.OleDbDataReader
                 dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If dr.HasRows Then
                     While dr.Read

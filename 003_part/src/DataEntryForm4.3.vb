@@ -276,7 +276,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Public Function IsRecordUnique(tglBaru As String, tglLama As String, qty As Integer, baris As Integer, bln_ As Boolean) As Boolean
         Try
             Dim sdr As System.Data.SqlClient.SqlDataReader
-            Dim adr As System.Data.OleDb.OleDbDataReader
+            Dim adr As OleDb.OleDbDataReader
             ' This is the same optional baris clause as in IsPeriodAvailable.
             Dim zOpt As String = String.Empty : If baris > 0 Then zOpt = CallerVerifier.GetString2(-1143333690) & baris.ToString & CallerVerifier.GetString2(-1144219520)
 

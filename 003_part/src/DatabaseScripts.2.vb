@@ -194,7 +194,7 @@ Partial Module DatabaseScripts
     Private Sub ExportLookupLists(ByVal databaseName As String)
         Try
 
-            Dim reader As System.Data.OleDb.OleDbDataReader
+            Dim reader As OleDb.OleDbDataReader
             Dim sqlQuery As String
             sqlQuery = CallerVerifier.GetString2(-1144472043)
             reader = DataAccess2.ExecuteReaderOnDatabase(sqlQuery, databaseName, String.Empty)
@@ -327,7 +327,7 @@ Partial Module DatabaseScripts
                 End If
 
             Else
-                Dim reader As System.Data.OleDb.OleDbDataReader
+                Dim reader As OleDb.OleDbDataReader
                 reader = DataAccess2.ExecuteReaderOnDatabase(sqlQuery, databaseName, String.Empty)
                 If reader.HasRows Then
                     While reader.Read
@@ -349,7 +349,7 @@ Partial Module DatabaseScripts
                     End While
                 End If
             Else
-                Dim reader As System.Data.OleDb.OleDbDataReader
+                Dim reader As OleDb.OleDbDataReader
                 reader = DataAccess2.ExecuteReaderOnDatabase(sqlQuery, databaseName, String.Empty)
                 If reader.HasRows Then
                     While reader.Read

@@ -144,7 +144,7 @@ Public NotInheritable Class DateRangeExportForm
                 rd.Close() : rd = Nothing
                 sw.Flush() : Stream.Flush() : Stream.Close()
             Else
-                Dim rd As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, GetSQL(), True)
+                Dim rd As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, GetSQL(), True)
                 Dim ENCODING_UTF_8 As System.Text.Encoding = System.Text.Encoding.GetEncoding("utf-8")
                 Dim Stream As New FileStream(FilePathEdit.Text, FileMode.Create)
                 Dim sw As New StreamWriter(Stream, ENCODING_UTF_8)

@@ -92,7 +92,7 @@ Public Class DateRangeForm2
                 dr_fatt.Close()
                 dr_fatt = Nothing
             Else
-                Dim dr_fatt As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                Dim dr_fatt As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If dr_fatt.HasRows Then
                     dr_fatt.Read()
                     TitleLabel.Text = dr_fatt("Numero") & " - " & dr_fatt("Cliente")

@@ -170,7 +170,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
                         sqlReader.Close() : sqlReader = Nothing
                     Else
-                        Dim oleReader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, acpa, True)
+                        Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, acpa, True)
                         If oleReader.HasRows Then
                             oleReader.Read()
                             detailEdit.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295887)))
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     End If
                     sqlReader.Close() : sqlReader = Nothing
                 Else
-                    Dim oleReader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, acpa, True)
+                    Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, acpa, True)
                     If oleReader.HasRows Then
                         oleReader.Read()
                         acoq = CByte(oleReader(CallerVerifier.GetString2(-1144295311)))

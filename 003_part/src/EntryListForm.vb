@@ -282,7 +282,7 @@ Partial Public NotInheritable Class EntryListForm
                 End If
                 reader.Close()
             Else
-                Dim oleReader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If oleReader.HasRows Then
                     oleReader.Read()
                     Me.OpeningEdit.EditValue = oleReader(CallerVerifier.GetString2(-1144489327))
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class EntryListForm
                     reader.Close()
                     reader = Nothing
                 Else
-                    Dim oleReader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _sql, True)
+                    Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _sql, True)
                     If oleReader.HasRows Then
                         oleReader.Read()
                         ProcessingState.PrimaryLayout.DocumentPrefix = CStr(oleReader("iUntCod"))

@@ -77,8 +77,8 @@ Public NotInheritable Class ImportForm2
             TableSchema = DataAccess2.GetTableSchema("P")
             Dim Cmd As String
             Dim nj As Integer
-            Dim Conn As New System.Data.OleDb.OleDbConnection(DataAccess2.ConnectionString)
-            Dim lCmd As New System.Data.OleDb.OleDbCommand
+            Dim Conn As New OleDbConnection(DataAccess2.ConnectionString)
+            Dim lCmd As New OleDbCommand
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             Dim Tran As OleDbTransaction = Conn.BeginTransaction()
             lCmd.Connection = Conn

@@ -5,7 +5,7 @@ Imports System.Text.RegularExpressions
 Public NotInheritable Class ItemEditForm
 #Region "Variabili"
     Private _IdPrg As Integer = 0 'Contine l'ID del documento da visualizzre
-    Private drAnagrafica As System.Data.OleDb.OleDbDataReader
+    Private drAnagrafica As OleDb.OleDbDataReader
     Private strSQLAnagrafica As String
     Private strRicerca As String
     Private _X, _Y As Integer

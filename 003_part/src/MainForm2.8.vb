@@ -349,7 +349,7 @@ Partial Public NotInheritable Class MainForm2
 
     Public Sub LoadItemsFromDatabase(ByVal sender As Object, ByVal e As EventArgs)
         Dim sqlS As System.Data.SqlClient.SqlDataReader
-        Dim oleS As System.Data.OleDb.OleDbDataReader
+        Dim oleS As OleDb.OleDbDataReader
         Try
             ' In selection mode only the selection window is opened and the panel is left alone.
             ' That is why the Finally block skips hiding the results page in that mode.

@@ -158,7 +158,7 @@ Public NotInheritable Class PageSetupForm
 
         Dim row As System.Data.DataRow, detail As System.Data.DataTable, table As System.Data.DataTable
         Dim sqlReader As System.Data.SqlClient.SqlDataReader
-        Dim oleReader As System.Data.OleDb.OleDbDataReader
+        Dim oleReader As OleDb.OleDbDataReader
         Dim report As DevExpress.XtraReports.UI.XtraReport
         Dim reportData As System.Data.DataSet
         Dim band As DevExpress.XtraReports.UI.DetailBand

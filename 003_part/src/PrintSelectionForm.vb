@@ -962,7 +962,7 @@ Public NotInheritable Class PrintSelectionForm
                     reader.Close()
                     reader = Nothing
                 Else
-                    Dim reader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sql, True)
+                    Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sql, True)
                     If reader.HasRows Then
                         While reader.Read()
                             lineCounter += 1

@@ -58,9 +58,9 @@ Partial Public NotInheritable Class RecordEditForm2
                         adapter.Fill(ds, "lineerrordescription")
                     End If
                 Else
-                    Dim adapter As System.Data.OleDb.OleDbDataAdapter = Nothing
+                    Dim adapter As OleDb.OleDbDataAdapter = Nothing
                     Call DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                    adapter = New System.Data.OleDb.OleDbDataAdapter(SqlCommandClass(colno), DataAccess2.ConnectionString)
+                    adapter = New OleDbDataAdapter(SqlCommandClass(colno), DataAccess2.ConnectionString)
                     ds = New DataSet
                     adapter.Fill(ds, "xeirografesb")
 

@@ -109,7 +109,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Public Function GetMismatchedItems(itemId As Integer) As String
 
         Dim reader As System.Data.SqlClient.SqlDataReader
-        Dim oleReader As System.Data.OleDb.OleDbDataReader
+        Dim oleReader As OleDb.OleDbDataReader
         Dim result As String
 
         Try
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Dim i As Integer
         Dim names As String
         Dim reader As System.Data.SqlClient.SqlDataReader
-        Dim oleReader As System.Data.OleDb.OleDbDataReader
+        Dim oleReader As OleDb.OleDbDataReader
         Dim result As String
 
         Try

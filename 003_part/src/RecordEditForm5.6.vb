@@ -224,7 +224,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
                 sqlReader.Close()
             Else
-                Dim oleReader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If oleReader.HasRows Then
                     Do While oleReader.Read
                         Numbers1.Add(CInt(oleReader(0))) : Amounts1.Add(CDec(oleReader(1)))

@@ -157,7 +157,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         ' This query must return the same column names as the SqlClient query above, because the
         ' reads below use the same keys.
         query = CallerVerifier.GetString2(-1143769915) & CStr(_recordId)
-        Dim oleReader As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
+        Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
         If oleReader.HasRows Then
           oleReader.Read()
           NotesMemo().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770211)))

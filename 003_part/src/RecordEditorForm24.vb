@@ -335,7 +335,7 @@ Public NotInheritable Class RecordEditorForm24
 
             Dim addedCount As Integer = 0
             Dim reader As System.Data.SqlClient.SqlDataReader
-            Dim oleDbReader As System.Data.OleDb.OleDbDataReader
+            Dim oleDbReader As OleDb.OleDbDataReader
 
             ' sourceId is an Integer, so only digits and an optional minus sign are appended.
             Dim query As String = CallerVerifier.GetString2(-1142279032) & CStr(sourceId)

@@ -118,7 +118,7 @@ Public Class ReportHelper
                         rd = Nothing
 
                     Else
-                        Dim oleRd As System.Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, qr, True)
+                        Dim oleRd As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, qr, True)
 
                         If oleRd.HasRows Then
 

@@ -250,7 +250,7 @@ Public NotInheritable Class ReportParametersForm6
 
             Else
                 DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim sqlConnection2 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
+                Dim sqlConnection2 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144368560))
                 sqlConnection2.SelectCommand.CommandText = GetAUSW2()
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144746991))
@@ -322,7 +322,7 @@ Public NotInheritable Class ReportParametersForm6
 
             Else
                 DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim sqlConnection2 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
+                Dim sqlConnection2 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144368560))
                 sqlConnection2.SelectCommand.CommandText = GetAUSW2()
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144746991))
