@@ -11,7 +11,7 @@ using AlnoLin;
 using AlnoLin.Program;
 using AlnoLin.General;
 using AlnoLin.General.Format;
-using AlnoLin.General.XmlLoaders;
+using Convert = System.Convert;
 
 namespace AlnoLin.Printing
 {

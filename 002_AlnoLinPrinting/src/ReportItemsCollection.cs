@@ -5,6 +5,7 @@ using System.Windows.Forms;
 using AlnoLin.Collections;
 using AlnoLin.General;
 using AlnoLin.Program;
+using Format = AlnoLin.General.Format;
 
 namespace AlnoLin.Printing
 {

@@ -1,6 +1,4 @@
 using System.Linq;
-using AlnoLin.Exceptions;
-using AlnoLin.Text;
 
 namespace AlnoLin.Collections
 {
@@ -17,6 +15,8 @@ namespace AlnoLin.Collections
         Change = 1, // - Item changed in collection.
         Remove = 2, // - Item removed from collection.
         Clear = 3,  // - All items removed from collection (Clear method called).
+        Insert = Add,     // - Item inserted at an index (another name of Add).
+        RemoveAll = Clear // - All items removed (another name of Clear).
     }
     /// <summary>
     /// Protype of the event.

@@ -2,7 +2,6 @@ using System;
 using System.Data;
 using System.Data.SqlTypes;
 using Microsoft.VisualBasic;
-using AlnoLin.Exceptions;
 
 namespace AlnoLin.Data
 {
@@ -21,7 +20,9 @@ namespace AlnoLin.Data
         /// </summary>
         TablesAndViews,
         TablesOnly,
-        ViewsOnly
+        ViewsOnly,
+        // Another name of the default: SqlDBUtils reads Nothing as "tables and views both".
+        Nothing = TablesAndViews
     }
 
     public enum DataBaseCheckRepairOption
@@ -184,7 +185,16 @@ namespace AlnoLin.Data
         /// Add script for use Filters for current and child tables.<para/>
         /// WARNING - Use INNER JOIN from filtration tables. Returns results only in the context of an inner join.
         /// </summary>
-        RelAndFiltersCurrentAndChild = 7
+        RelAndFiltersCurrentAndChild = 7,
+        /// <summary>
+        /// Other names: None and NULL for the default Original ("no mode chosen yet"); Filter and
+        /// UseSelectTextIfSortsExists for the search of SelectChildRow and SelectRow, which read with
+        /// the filters of the current table.
+        /// </summary>
+        None = Original,
+        NULL = Original,
+        Filter = FiltersCurrentTable,
+        UseSelectTextIfSortsExists = FiltersCurrentTable
     }
 
     /// <summary>
@@ -193,7 +203,9 @@ namespace AlnoLin.Data
     public enum SortOrder
     {
         SortOrderAsc = 0,
-        SortOrderDesc = 1
+        SortOrderDesc = 1,
+        Ascending = SortOrderAsc,
+        Descending = SortOrderDesc
     }
 
     public enum TableIdentityColumnCheckOption

@@ -58,6 +58,11 @@ namespace AlnoLin.Data
 		}
 
 
+		public BindRelation(string cBindRelationName, BindDataSet oBindTataSet, DataColumn oParentColumn, DataColumn oChildColumn)
+			: this(cBindRelationName, oBindTataSet, new DataColumn[]{oParentColumn}, new DataColumn[]{oChildColumn})
+		{
+		}
+
 		public BindRelation(BindDataSet oBindDataSet, string cBindRelationName, string cParentBindTableName, string cChildBindTableName, string[] caParentColumnNames, string[] caChildColumnNames)
 		{
 			BindTablesNotExistExeption(oBindDataSet, cParentBindTableName, cChildBindTableName);

@@ -447,7 +447,7 @@ namespace AlnoLin.Data
         /// <summary>
         /// FrmFilterFromTo_Closing. Περίληψη.
         /// </summary>
-        private void Frm_FilterFromTo_Closing(object sender, CancelEventArgs e)
+        private void Frm_FilterFromTo_Closing(object sender, System.ComponentModel.CancelEventArgs e)
         {
             // Δεν κλείνει η φόρμα απλά κρύβεται.
             e.Cancel = true;

@@ -1,6 +1,5 @@
 using System.Data.SqlTypes;
 using Microsoft.VisualBasic;
-using AlnoLin.Exceptions;
 
 namespace AlnoLin.Data
 {
@@ -11,7 +10,9 @@ namespace AlnoLin.Data
     public enum ProviderType
     {
         MsSqlOleDb = 0,
-        MsJetOleDb = 1
+        MsJetOleDb = 1,
+        // Another name of the SQL Server provider (SqlReadAdapter reports MsSqlOleDb).
+        MsSqlClient = MsSqlOleDb
     }
 
 }

@@ -32,7 +32,11 @@ namespace AlnoLin.General
     {
         TableColumnName = 0,
         TableColumnTypeLenght = 1,
-        TableColumnFirstValue = 2
+        TableColumnFirstValue = 2,
+        // Other names used by SelectChildRow (widths from the column types) and SelectRow (widths
+        // from the column names).
+        Width = TableColumnTypeLenght,
+        MemberCtrl = TableColumnName
     }
 
 }

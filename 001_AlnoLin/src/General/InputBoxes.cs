@@ -84,6 +84,11 @@ namespace AlnoLin.General
       return InputBoxStr(Application.ProductName, cMessage, cDefaultValue, -1, -1);
     }
     //  -----------------------------------------------------------------------   
+    public static String InputBoxStr(String cFormTitle, String cMessage, String cDefaultValue)
+    {
+      return InputBoxStr(cFormTitle, cMessage, cDefaultValue, -1, -1);
+    }
+    //  -----------------------------------------------------------------------   
     public static String InputBoxStr(String cFormTitle, String cMessage, String cDefaultValue, Control oCtrlToAlignDisplay)
     {
       // 402 by 122 is the dialog's outer size for its 396 by 98 client area.

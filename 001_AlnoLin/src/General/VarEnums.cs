@@ -8,7 +8,17 @@ namespace AlnoLin.General
         Boolean = 1,
         String = 2,
         Numeric = 3,
-        DateTime = 4
+        DateTime = 4,
+        // Other names used by the controls and the printing library.
+        Logical = Boolean,
+        LOGICAL = Boolean,
+        TEXT = String,
+        Number = Numeric,
+        NUMERIC = Numeric,
+        DATE = DateTime,
+        // Decimal columns, which SelectChildRow searches with LIKE; Field.GetVariableGroupType
+        // gives Numeric for every number type.
+        Decimal = 5
     }
 
     /// <summary>
@@ -45,7 +55,15 @@ namespace AlnoLin.General
         NoAction = 0,
         ClearInFirstChar = 1,
         SelectAllText = 2,
-        ValueNotEmpty = 4
+        ValueNotEmpty = 4,
+        // Other names: None for NoAction, SelectOnFocus for SelectAllText, and for ValueNotEmpty
+        // (the check that FieldEdit's validating routine makes) the names that SelectRow and
+        // SelectChildRow clear while focus stays inside them.
+        None = NoAction,
+        SelectOnFocus = SelectAllText,
+        MustHaveNonEmptyValue = ValueNotEmpty,
+        AllowValidatingRoutine = ValueNotEmpty,
+        AllowLeave = ValueNotEmpty
     }
 
 }

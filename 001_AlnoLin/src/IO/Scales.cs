@@ -6,7 +6,9 @@ namespace AlnoLin.IO
     public enum Scales
     {
         Elicom = 0,
-        Vedia_VDS = 1
+        Vedia_VDS = 1,
+        // Another name of the first model: Scale reads Uwe beside Vedia_VDS, "both known models".
+        Uwe = Elicom
     }
 
 }

@@ -9,6 +9,7 @@ namespace AlnoLin.Program
     using AlnoLin.Data;
     using AlnoLin.Data.SqlClient;
     using Format = AlnoLin.General.Format;
+    using Convert = System.Convert;
 
     /// <summary>
     /// The DbTable Προγράμματος_Χρήσεις

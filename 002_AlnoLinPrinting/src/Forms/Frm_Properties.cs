@@ -5,6 +5,7 @@ using System.Windows.Forms;
 using AlnoLin.General;
 using System.Drawing;
 using AlnoLin.Collections;
+using Format = AlnoLin.General.Format;
 
 namespace AlnoLin.Printing.Forms
 {

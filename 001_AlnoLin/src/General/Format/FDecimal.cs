@@ -1,7 +1,6 @@
 using System;
 using System.Data;
 using System.Windows.Forms;
-using AlnoLin.Common;
 using AlnoLin.Data;
 
 namespace AlnoLin.General.Format
