@@ -159,11 +159,11 @@ Public NotInheritable Class SoapDataClient
 
 
     Private Sub TestNewGetAllegatoAFM()
-        Dim ggpsMyws As AlnoLin.Soap.Ggps.GgpsReadAFM = New AlnoLin.Soap.Ggps.GgpsReadAFM(UserName(), Password(), CallerVerifier.GetString2(-1143475448))
+        Dim ggpsMyws As SoapDataClient = New SoapDataClient(UserName(), Password(), CallerVerifier.GetString2(-1143475448))
         Dim ds As DataSet
         Dim dtrow As DataRow
 
-        ds = ggpsMyws.ReadAFM(CallerVerifier.GetString2(-1143475448))
+        ds = ggpsMyws.Fetch(CallerVerifier.GetString2(-1143475448))
 
         If Not ds Is Nothing Then
             If ds.Tables(CallerVerifier.GetString2(-1143475432)).Rows(0).Item(CallerVerifier.GetString2(-1143474964)).ToString.Length > 0 Then
