@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class AboutForm2
+Partial Class AboutForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     <System.Diagnostics.DebuggerNonUserCode()>

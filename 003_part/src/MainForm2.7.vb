@@ -305,7 +305,7 @@ Partial Public NotInheritable Class MainForm2
 
             ElseIf e.KeyCode = Keys.X And e.Alt And e.Shift Then
 
-                GridHelper.ShowAlert(My.Forms.MainForm, 3000, 0, "Informasi", "Waktu proses: " & Math.Round(_elapsed.TotalSeconds, 2).ToString() & " detik", ImageResources.BitmapResource001)
+                GridHelper.ShowAlert(My.Forms.AppHost, 3000, 0, "Informasi", "Waktu proses: " & Math.Round(_elapsed.TotalSeconds, 2).ToString() & " detik", ImageResources.BitmapResource001)
 
             End If
 

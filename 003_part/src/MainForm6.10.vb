@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 Imports DevExpress.XtraBars.Alerter
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     ''' <summary>

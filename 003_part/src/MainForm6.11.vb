@@ -14,7 +14,7 @@ Imports DevExpress.Spreadsheet
 Imports DevExpress.XtraSpreadsheet.Commands
 Imports DevExpress.XtraRichEdit
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     Private Sub OpenReportDialog(sender As Object, e As ItemClickEventArgs)

@@ -14,7 +14,7 @@ Imports System.Drawing.Printing
 Imports System.Drawing.Imaging
 Imports System.Windows.Forms
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     Private Sub ShowCoutWindow(ByVal sender As Object, ByVal e As ItemClickEventArgs)

@@ -1,4 +1,4 @@
-Partial Class MainForm6
+Partial Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Button01 As DevExpress.XtraBars.BarButtonItem

@@ -10,7 +10,7 @@ Imports DevExpress.XtraBars.Docking2010.Views
 Imports DevExpress.XtraBars.Docking2010.Views.Tabbed
 
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>

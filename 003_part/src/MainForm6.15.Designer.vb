@@ -1,4 +1,4 @@
-Partial NotInheritable Class MainForm6
+Partial NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Button516 As DevExpress.XtraBars.BarButtonItem

@@ -5,7 +5,7 @@ Option Infer Off
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     ''' <summary>

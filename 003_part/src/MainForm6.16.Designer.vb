@@ -1,6 +1,6 @@
 Imports DevExpress.XtraBars
 
-Partial NotInheritable Class MainForm6
+Partial NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Button547 As BarButtonItem

@@ -1,4 +1,4 @@
-Partial Class MainForm6
+Partial Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
@@ -197,6 +197,14 @@ Partial Class MainForm6
         Else
             GridHelper.ShowStatusAlert("Pas de mise à jour disponible", 5000)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' RemoteSync.CheckPending(True) calls this when updates are pending; it opens the same view
+    ''' as RetryOrWarn does.
+    ''' </summary>
+    Friend Sub ShowPendingUpdates()
+        Me.OpenLargeForm(Nothing, Nothing)
     End Sub
 
     Private Sub RunWithControlLocked(ByVal sender As Object, ByVal e As EventArgs)

@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 Imports Microsoft.Win32
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub OpenLicensedUtility(sender As Object, e As ItemClickEventArgs)

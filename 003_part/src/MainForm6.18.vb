@@ -1,4 +1,4 @@
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub OpenListForm3(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

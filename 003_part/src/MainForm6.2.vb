@@ -1,4 +1,4 @@
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Button584 As DevExpress.XtraBars.BarButtonItem
@@ -40,6 +40,8 @@ Partial Public NotInheritable Class MainForm6
     Friend WithEvents Button611 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button612 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button613 As DevExpress.XtraBars.BarButtonItem
+
+    Private PageIndex As Integer
 
     Private Function GetActiveIndex() As Integer
         Return Me.PageIndex

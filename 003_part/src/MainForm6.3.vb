@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 Imports Microsoft.Win32
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     Friend WithEvents BarManager1 As BarManager

@@ -1,4 +1,4 @@
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents SubItem22 As DevExpress.XtraBars.BarSubItem

@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     Public Sub RunStartupSequence()

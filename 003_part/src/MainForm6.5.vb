@@ -8,7 +8,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 Imports Microsoft.Win32
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
     ''' <summary>

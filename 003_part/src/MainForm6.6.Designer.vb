@@ -1,6 +1,6 @@
 Imports DevExpress.XtraBars
 
-Partial Class MainForm6
+Partial Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Button012 As BarButtonItem

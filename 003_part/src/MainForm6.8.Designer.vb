@@ -1,6 +1,6 @@
 Imports DevExpress.XtraBars
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents ToolbarButton1 As BarButtonItem

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraSplashScreen
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors
 
-Partial Public NotInheritable Class MainForm6
+Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>

@@ -156,13 +156,13 @@ Public NotInheritable Class ProcessingState
             ' unless an owned form is already activated.
             If Not firstExists And Not secondExists Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142988018)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If Not FormLauncher.ActivateOwnedForm(My.Forms.MainForm, CallerVerifier.GetString2(-1143481793)) Then
-                    My.Forms.MainForm.AddOwnedForm(My.Forms.SetupForm)
+                If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143481793)) Then
+                    My.Forms.AppHost.AddOwnedForm(My.Forms.SetupForm)
                     My.Forms.SetupForm.Show()
                 End If
             ElseIf firstExists And secondExists Then
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
-                My.Forms.ModeChoiceForm.Show(My.Forms.MainForm)
+                My.Forms.ModeChoiceForm.Show(My.Forms.AppHost)
             ElseIf firstExists Then
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
                 OpenDocument(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty))
@@ -185,17 +185,17 @@ Public NotInheritable Class ProcessingState
             If System.IO.File.Exists(path) Then
                 ' A new MainForm2 is created only when ActivateOwnedForm finds no owned form to
                 ' bring forward.
-                If Not FormLauncher.ActivateOwnedForm(My.Forms.MainForm, CallerVerifier.GetString2(-1143061635)) Then
+                If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143061635)) Then
 
                     Dim frm As New MainForm2(path)
-                    My.Forms.MainForm.AddOwnedForm(frm)
+                    My.Forms.AppHost.AddOwnedForm(frm)
                     frm.Show()
 
                 End If
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144011247)), path), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If Not FormLauncher.ActivateOwnedForm(My.Forms.MainForm, CallerVerifier.GetString2(-1143481793)) Then
-                    My.Forms.MainForm.AddOwnedForm(My.Forms.SetupForm)
+                If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143481793)) Then
+                    My.Forms.AppHost.AddOwnedForm(My.Forms.SetupForm)
                     My.Forms.SetupForm.Show()
                 End If
             End If
@@ -1922,7 +1922,7 @@ Public NotInheritable Class ProcessingState
             ' Runs on every exit, including the early refusals, so the caption always shows the
             ' duration of the last attempt in seconds, rounded to three decimals.
             Dim mtk As TimeSpan = Now.Subtract(startTime)
-            My.Forms.MainForm.GetTimingBarItem().Caption = System.Math.Round(mtk.TotalSeconds, 3).ToString()
+            My.Forms.AppHost.GetTimingBarItem().Caption = System.Math.Round(mtk.TotalSeconds, 3).ToString()
 
         End Try
     End Function

@@ -14,6 +14,12 @@ Public NotInheritable Class TableLoader
         PickTable As New DataTable, PickDetailTable As New DataTable, ProductTable As DataTable, LinkedTable As DataTable, ListTable As DataTable, SettingsTable As DataTable,
         OrderTable As DataTable, DetailTable As DataTable, KeyedTable As DataTable, BasicTable As DataTable, ExtraTable As DataTable
 
+    ' The imported CallerVerifier.GetString2, named here so that the unqualified calls below
+    ' don't also find the resource module's GetString2().
+    Private Shared Function GetString2(ByVal id As Integer) As String
+        Return CallerVerifier.GetString2(id)
+    End Function
+
     ''' <summary>
     ''' Loads orders, details, the keyed table and the basic table in that order. If one step
     ''' throws, the tables before it are already replaced and the tables after it keep their old

@@ -77,7 +77,7 @@ Partial Public NotInheritable Class WooCommerceSync
 
             ' The splash form opens before the URL check, so the Finally block must close it on
             ' the early returns as well.
-            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(My.Forms.MainForm, GetType(WaitForm), True, True, False)
+            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(My.Forms.AppHost, GetType(WaitForm), True, True, False)
 
             Dim siteUrl As String = DatabaseHelper.BuildRecordText(0, String.Empty)
             If siteUrl.Length = 0 Then
