@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class AboutForm
+Partial Class AboutForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
     <System.Diagnostics.DebuggerNonUserCode()>

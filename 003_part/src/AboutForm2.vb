@@ -10,7 +10,7 @@ Imports System.ServiceProcess
 ''' Loads all licence, sync and account details once, in Load. The three fields below are filled by
 ''' the profile procedures and are read later by FeedbackButton_Click.
 ''' </summary>
-Public NotInheritable Class AboutForm
+Public NotInheritable Class AboutForm2
     ''' <summary>
     ''' These stay empty unless a profile procedure returns a non-DBNull output. An empty
     ''' strAccount_Type blocks the feedback mail.

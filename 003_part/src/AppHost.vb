@@ -64,12 +64,12 @@ Partial Public NotInheritable Class AppHost
         Return My.Forms.SettingsForm
     End Function
 
-    Friend Shared Function AboutForm() As AboutForm
-        Return My.Forms.AboutForm
+    Friend Shared Function AboutForm() As AboutForm2
+        Return My.Forms.AboutForm2
     End Function
 
-    Friend Shared Function GetAboutForm() As AboutForm
-        Return My.Forms.AboutForm
+    Friend Shared Function GetAboutForm() As AboutForm2
+        Return My.Forms.AboutForm2
     End Function
 
     Friend Shared Function ActivationForm() As ActivationForm

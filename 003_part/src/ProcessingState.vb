@@ -84,15 +84,15 @@ Public NotInheritable Class ProcessingState
 
             Select Case mode
                 Case 1
-                    CurrentForm = My.Forms.AboutForm
-                    ServiceRegistry.SetSlot02(My.Forms.AboutForm)
+                    CurrentForm = My.Forms.AboutForm2
+                    ServiceRegistry.SetSlot02(My.Forms.AboutForm2)
                 Case 2
                     CurrentForm = My.Forms.InfoDialog
                     ServiceRegistry.SetSlot03(My.Forms.InfoDialog)
                 ' Any other mode uses AboutForm without registering it in a slot and loads no
                 ' picture.
                 Case Else
-                    CurrentForm = My.Forms.AboutForm
+                    CurrentForm = My.Forms.AboutForm2
             End Select
 
             CurrentForm.Tag = mode

@@ -191,7 +191,7 @@ Public Class ReportHelper
     End Sub
 
     Public Shared Sub ApplyImageWatermark(xTa As DevExpress.XtraReports.UI.XtraReport)
-        xTa.Watermark.Image = Drawing.Bitmap.FromFile(My.Settings.sets_logo_3)
+        xTa.Watermark.Image = Drawing.Bitmap.FromFile(SettingsModule.Settings.sets_logo_3)
 
         xTa.Watermark.ImageAlign = System.Drawing.ContentAlignment.TopCenter
 
