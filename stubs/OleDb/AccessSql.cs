@@ -11,7 +11,7 @@ namespace OleDb
     /// (OLE DB binds by position, not by name); #date# literals and Now become DateTime values bound
     /// in their place; TOP n becomes LIMIT n; &amp; becomes ||; @@IDENTITY becomes last_insert_rowid();
     /// IsNull(x) becomes ((x) IS NULL); Year(x) and Month(x) read the stored date.
-    /// Quoted strings and [names] are copied as they are.
+    /// Quoted strings and [names] are copied as they are; IIf runs as SQLite's own iif.
     /// </summary>
     internal static class AccessSql
     {
