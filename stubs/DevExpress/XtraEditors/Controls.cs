@@ -1,0 +1,274 @@
+// Stand-in for DevExpress (not served here): the editors' enums, buttons, items and event arguments.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using DevExpress.Utils;
+
+namespace DevExpress.XtraEditors
+{
+    public enum ImageLocation { Default, TopLeft, TopCenter, TopRight, MiddleLeft, MiddleCenter, MiddleRight, BottomLeft, BottomCenter, BottomRight }
+    public enum LabelAutoSizeMode { Default, None, Horizontal, Vertical }
+    public enum FindMode { Default, Always, FindClick }
+    public enum SplitPanelVisibility { Both, Panel1, Panel2 }
+    public enum SplitFixedPanel { None, Panel1, Panel2 }
+    public enum FormatConditionValueType { Automatic, Number, Percent }
+    public enum FormatConditionDataUpdateTrigger { None, ValueChanged, ValueIncreased, ValueDecreased }
+}
+
+namespace DevExpress.XtraEditors.Controls
+{
+    public enum ButtonPredefines { Glyph, Close, Right, Left, Up, Down, Ellipsis, Combo, SpinUp, SpinDown, SpinRight, SpinLeft, Plus, Minus, Redo, Undo, Delete, Search, Clear, Separator, DropDown, OK }
+    public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
+    public enum TextEditStyles { Standard, DisableTextEditor, HideTextEditor }
+    public enum PictureSizeMode { Clip, Stretch, Zoom, StretchHorizontal, StretchVertical, Squeeze }
+    public enum CheckStyles { Standard, Radio, UserDefined, Style1, Style2, Style3, Style4, Style5, Style6, Style7, Style8, Style9, Style10, Style11, Style12, Style13, Style14, Style15, Style16 }
+    public enum BestFitMode { None, BestFit, BestFitResizePopup }
+    public enum ExceptionMode { Default, DisplayError, ThrowException, NoAction, Ignore }
+    public enum EditValueChangedFiringMode { Default, Buffered }
+    public enum PopupCloseMode { Normal, Cancel, Immediate, CloseUpKey, ButtonClick }
+    public enum CameraMenuItemVisibility { Auto, Always, Never }
+    public enum SearchMode { Default, AutoComplete, AutoFilter, OnlyInPopup, AutoSearch }
+
+    // A button of a button edit; Combo/DropDown/Down open the popup, Clear/Delete clear the value.
+    public class EditorButton
+    {
+        public EditorButton() : this(ButtonPredefines.Ellipsis) { }
+        public EditorButton(ButtonPredefines kind) { Kind = kind; }
+        public EditorButton(ButtonPredefines kind, string caption) : this(kind) { Caption = caption; }
+        public ButtonPredefines Kind { get; set; }
+        public string Caption { get; set; } = "";
+        public bool Visible { get; set; } = true;
+        public bool Enabled { get; set; } = true;
+        public bool IsLeft { get; set; }
+        public int Width { get; set; } = -1;
+        public object Tag { get; set; }
+        public string ToolTip { get; set; }
+        public SuperToolTip SuperTip { get; set; }
+        public Image Image { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public int Index { get; internal set; }
+    }
+
+    public class EditorButtonCollection : List<EditorButton>
+    {
+        public event EventHandler CollectionChanged;
+        public new void Add(EditorButton b) { base.Add(b); Changed(); }
+        public void AddRange(EditorButton[] buttons) { base.AddRange(buttons); Changed(); }
+        public new void Clear() { base.Clear(); Changed(); }
+        public new bool Remove(EditorButton b) { bool r = base.Remove(b); Changed(); return r; }
+        public new void RemoveAt(int i) { base.RemoveAt(i); Changed(); }
+        public void Changed() { for (int i = 0; i < Count; i++) this[i].Index = i; CollectionChanged?.Invoke(this, EventArgs.Empty); }
+    }
+
+    public class ButtonPressedEventArgs : EventArgs
+    {
+        public ButtonPressedEventArgs(EditorButton button) { Button = button; }
+        public EditorButton Button { get; }
+    }
+    public delegate void ButtonPressedEventHandler(object sender, ButtonPressedEventArgs e);
+
+    public class ChangingEventArgs : CancelEventArgs
+    {
+        public ChangingEventArgs(object oldValue, object newValue) { OldValue = oldValue; NewValue = newValue; }
+        public object OldValue { get; }
+        public object NewValue { get; set; }
+    }
+    public delegate void ChangingEventHandler(object sender, ChangingEventArgs e);
+
+    public class CloseUpEventArgs : EventArgs
+    {
+        public CloseUpEventArgs(object value, bool acceptValue, PopupCloseMode closeMode) { Value = value; AcceptValue = acceptValue; CloseMode = closeMode; }
+        public CloseUpEventArgs(object value) : this(value, true, PopupCloseMode.Normal) { }
+        public object Value { get; set; }
+        public bool AcceptValue { get; set; }
+        public PopupCloseMode CloseMode { get; }
+    }
+    public delegate void CloseUpEventHandler(object sender, CloseUpEventArgs e);
+
+    public class ClosedEventArgs : EventArgs
+    {
+        public ClosedEventArgs(PopupCloseMode closeMode) { CloseMode = closeMode; }
+        public PopupCloseMode CloseMode { get; }
+    }
+    public delegate void ClosedEventHandler(object sender, ClosedEventArgs e);
+
+    // Raised by a grid when an editor's value is validated; handlers set Valid and ErrorText.
+    public class BaseContainerValidateEditorEventArgs : EventArgs
+    {
+        public BaseContainerValidateEditorEventArgs(object value) { Value = value; }
+        public object Value { get; set; }
+        public bool Valid { get; set; } = true;
+        public string ErrorText { get; set; }
+    }
+    public delegate void BaseContainerValidateEditorEventHandler(object sender, BaseContainerValidateEditorEventArgs e);
+
+    public class ExceptionEventArgs : EventArgs
+    {
+        public ExceptionEventArgs(string errorText, Exception exception) { ErrorText = errorText; Exception = exception; }
+        public string ErrorText { get; set; }
+        public Exception Exception { get; }
+        public ExceptionMode ExceptionMode { get; set; }
+        public string WindowCaption { get; set; }
+        public string WindowText { get; set; }
+    }
+
+    public class InvalidValueExceptionEventArgs : ExceptionEventArgs
+    {
+        public InvalidValueExceptionEventArgs(string errorText, Exception exception, object value) : base(errorText, exception) { Value = value; }
+        public object Value { get; }
+    }
+    public delegate void InvalidValueExceptionEventHandler(object sender, InvalidValueExceptionEventArgs e);
+
+    // Items of combo boxes, radio groups and checked lists.
+    public class ComboBoxItemCollection : List<object>
+    {
+        public event EventHandler CollectionChanged;
+        int updates;
+        public new void Add(object item) { base.Add(item); Changed(); }
+        public void AddRange(object[] items) { base.AddRange(items); Changed(); }
+        public new void AddRange(IEnumerable<object> items) { base.AddRange(items); Changed(); }
+        public new void Insert(int index, object item) { base.Insert(index, item); Changed(); }
+        public new void Clear() { base.Clear(); Changed(); }
+        public new bool Remove(object item) { bool r = base.Remove(item); Changed(); return r; }
+        public new void RemoveAt(int index) { base.RemoveAt(index); Changed(); }
+        public void BeginUpdate() { updates++; }
+        public void EndUpdate() { if (updates > 0) updates--; Changed(); }
+        void Changed() { if (updates == 0) CollectionChanged?.Invoke(this, EventArgs.Empty); }
+    }
+
+    public class RadioGroupItem
+    {
+        public RadioGroupItem() { }
+        public RadioGroupItem(object value, string description) { Value = value; Description = description; }
+        public RadioGroupItem(object value, string description, bool enabled) : this(value, description) { Enabled = enabled; }
+        public object Value { get; set; }
+        public string Description { get; set; } = "";
+        public bool Enabled { get; set; } = true;
+        public object Tag { get; set; }
+        public override string ToString() { return Description; }
+    }
+
+    public class RadioGroupItemCollection : List<RadioGroupItem>
+    {
+        public event EventHandler CollectionChanged;
+        public new void Add(RadioGroupItem item) { base.Add(item); CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public void AddRange(RadioGroupItem[] items) { base.AddRange(items); CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public new void Clear() { base.Clear(); CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public int GetItemIndexByValue(object value)
+        {
+            for (int i = 0; i < Count; i++) if (Equals(this[i].Value, value) || Convert.ToString(this[i].Value) == Convert.ToString(value) && value != null) return i;
+            return -1;
+        }
+    }
+
+    public class CheckedListBoxItem
+    {
+        public CheckedListBoxItem() { }
+        public CheckedListBoxItem(object value) { Value = value; }
+        public CheckedListBoxItem(object value, bool isChecked) : this(value) { CheckState = isChecked ? System.Windows.Forms.CheckState.Checked : System.Windows.Forms.CheckState.Unchecked; }
+        public CheckedListBoxItem(object value, string description) : this(value) { Description = description; }
+        public CheckedListBoxItem(object value, string description, System.Windows.Forms.CheckState checkState) : this(value, description) { CheckState = checkState; }
+        public CheckedListBoxItem(object value, string description, System.Windows.Forms.CheckState checkState, bool enabled) : this(value, description, checkState) { Enabled = enabled; }
+        public object Value { get; set; }
+        public string Description { get; set; }
+        public System.Windows.Forms.CheckState CheckState { get; set; }
+        public bool Enabled { get; set; } = true;
+        public object Tag { get; set; }
+        public bool Checked { get { return CheckState == System.Windows.Forms.CheckState.Checked; } set { CheckState = value ? System.Windows.Forms.CheckState.Checked : System.Windows.Forms.CheckState.Unchecked; } }
+        public override string ToString() { return string.IsNullOrEmpty(Description) ? Convert.ToString(Value) : Description; }
+    }
+
+    // Items of list boxes; the list box controls keep them in their WinForms list.
+    public class ListBoxItemCollection : IEnumerable
+    {
+        protected readonly IList Store;
+        public ListBoxItemCollection() : this(new ArrayList()) { }
+        public ListBoxItemCollection(IList store) { Store = store; }
+        public event EventHandler CollectionChanged;
+        protected void OnChanged() { CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public int Count { get { return Store.Count; } }
+        public object this[int index] { get { return Store[index]; } set { Store[index] = value; OnChanged(); } }
+        public virtual int Add(object item) { int i = Store.Add(item); OnChanged(); return i; }
+        public void AddRange(object[] items) { foreach (var i in items) Store.Add(i); OnChanged(); }
+        public void Insert(int index, object item) { Store.Insert(Math.Max(0, Math.Min(index, Store.Count)), item); OnChanged(); }
+        public void Remove(object item) { Store.Remove(item); OnChanged(); }
+        public void RemoveAt(int index) { Store.RemoveAt(index); OnChanged(); }
+        public void Clear() { Store.Clear(); OnChanged(); }
+        public bool Contains(object item) { return Store.Contains(item); }
+        public int IndexOf(object item) { return Store.IndexOf(item); }
+        public void BeginUpdate() { }
+        public void EndUpdate() { OnChanged(); }
+        public IEnumerator GetEnumerator() { return Store.GetEnumerator(); }
+    }
+
+    public class CheckedListBoxItemCollection : ListBoxItemCollection, IEnumerable<CheckedListBoxItem>
+    {
+        public new CheckedListBoxItem this[int index] { get { return (CheckedListBoxItem)Store[index]; } }
+        public override int Add(object value) { return base.Add(value as CheckedListBoxItem ?? new CheckedListBoxItem(value)); }
+        public CheckedListBoxItem Add(object value, bool isChecked) { var i = new CheckedListBoxItem(value, isChecked); Add(i); return i; }
+        public CheckedListBoxItem Add(object value, string description) { var i = new CheckedListBoxItem(value, description); Add(i); return i; }
+        public CheckedListBoxItem Add(object value, string description, System.Windows.Forms.CheckState state, bool enabled) { var i = new CheckedListBoxItem(value, description, state, enabled); Add(i); return i; }
+        public void AddRange(CheckedListBoxItem[] items) { AddRange((object[])items); }
+        public CheckedListBoxItem Find(Predicate<CheckedListBoxItem> match) { foreach (CheckedListBoxItem i in Store) if (match(i)) return i; return null; }
+        public new IEnumerator<CheckedListBoxItem> GetEnumerator() { foreach (CheckedListBoxItem i in Store) yield return i; }
+    }
+
+    public class ImageComboBoxItem
+    {
+        public ImageComboBoxItem() { }
+        public ImageComboBoxItem(object value) { Value = value; Description = Convert.ToString(value); }
+        public ImageComboBoxItem(string description, object value) { Description = description; Value = value; }
+        public ImageComboBoxItem(string description, object value, int imageIndex) : this(description, value) { ImageIndex = imageIndex; }
+        public ImageComboBoxItem(string description, int imageIndex) : this(description, (object)description, imageIndex) { }
+        public object Value { get; set; }
+        public string Description { get; set; }
+        public int ImageIndex { get; set; } = -1;
+        public override string ToString() { return Description; }
+    }
+
+    public class ImageComboBoxItemCollection : List<ImageComboBoxItem>
+    {
+        public event EventHandler CollectionChanged;
+        public new void Add(ImageComboBoxItem item) { base.Add(item); CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public void AddRange(ImageComboBoxItem[] items) { base.AddRange(items); CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public new void Clear() { base.Clear(); CollectionChanged?.Invoke(this, EventArgs.Empty); }
+        public ImageComboBoxItem GetItem(object value) { return Find(i => Equals(i.Value, value)); }
+    }
+
+    // A column of a lookup's popup.
+    public class LookUpColumnInfo
+    {
+        public LookUpColumnInfo() { }
+        public LookUpColumnInfo(string fieldName) { FieldName = fieldName; Caption = fieldName; }
+        public LookUpColumnInfo(string fieldName, string caption) : this(fieldName) { Caption = caption; }
+        public LookUpColumnInfo(string fieldName, string caption, int width) : this(fieldName, caption) { Width = width; }
+        public LookUpColumnInfo(string fieldName, int width) : this(fieldName) { Width = width; }
+        public LookUpColumnInfo(string fieldName, int width, string caption) : this(fieldName, caption, width) { }
+        public LookUpColumnInfo(string fieldName, string caption, int width, FormatType formatType, string formatString, bool visible, HorzAlignment alignment)
+            : this(fieldName, caption, width) { FormatType = formatType; FormatString = formatString; Visible = visible; Alignment = alignment; }
+        public string FieldName { get; set; }
+        public string Caption { get; set; }
+        public int Width { get; set; } = 20;
+        public bool Visible { get; set; } = true;
+        public FormatType FormatType { get; set; }
+        public string FormatString { get; set; }
+        public HorzAlignment Alignment { get; set; }
+    }
+
+    public class LookUpColumnInfoCollection : List<LookUpColumnInfo>
+    {
+        public void AddRange(LookUpColumnInfo[] columns) { base.AddRange(columns); }
+        public LookUpColumnInfo this[string fieldName] { get { return Find(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)); } }
+        public int VisibleCount { get { return FindAll(c => c.Visible).Count; } }
+    }
+
+    public class ProcessNewValueEventArgs : EventArgs
+    {
+        public ProcessNewValueEventArgs(object displayValue) { DisplayValue = displayValue; }
+        public object DisplayValue { get; set; }
+        public bool Handled { get; set; }
+    }
+    public delegate void ProcessNewValueEventHandler(object sender, ProcessNewValueEventArgs e);
+}
