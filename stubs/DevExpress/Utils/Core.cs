@@ -118,17 +118,6 @@ namespace DevExpress.Utils
         }
     }
 
-    // A point in report units.
-    [TypeConverter(typeof(ExpandableObjectConverter))]
-    public struct PointFloat
-    {
-        public PointFloat(float x, float y) { X = x; Y = y; }
-        public float X { get; set; }
-        public float Y { get; set; }
-        public static implicit operator PointF(PointFloat p) { return new PointF(p.X, p.Y); }
-        public override string ToString() { return "{X=" + X + ", Y=" + Y + "}"; }
-    }
-
     public class HyperlinkClickEventArgs : EventArgs
     {
         public string Link { get; set; }
