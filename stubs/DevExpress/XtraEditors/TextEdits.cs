@@ -99,6 +99,7 @@ namespace DevExpress.XtraEditors.Repository
     {
         public RepositoryItemCalcEdit() { Mask.MaskType = MaskType.Numeric; Mask.EditMask = "G"; }
         public int Precision { get; set; } = 6;
+        public bool ShowCloseButton { get; set; }
     }
 
     public class RepositoryItemTimeEdit : RepositoryItemButtonEdit
@@ -111,6 +112,7 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemDateEdit : RepositoryItemPopupBase
     {
         public RepositoryItemDateEdit() { Mask.MaskType = MaskType.DateTime; Mask.EditMask = "d"; }
+        public string EditMask { get { return Mask.EditMask; } set { Mask.EditMask = value; } }
         public RepositoryItemTimeEdit VistaTimeProperties { get; } = new RepositoryItemTimeEdit();
         public RepositoryItemTimeEdit CalendarTimeProperties { get; } = new RepositoryItemTimeEdit();
         public bool ShowWeekNumbers { get; set; }
