@@ -109,8 +109,8 @@ namespace DevExpress.XtraBars
         public IEnumerator GetEnumerator() => infos.GetEnumerator();
     }
 
-    // Where a view of an item is shown: in a menu (main menu or drop-down), a tool bar or a status bar.
-    internal enum ViewPlace { Menu, Tool, Status }
+    // Where a view of an item is shown: in a drop-down menu, the main menu bar, a tool bar or a status bar.
+    internal enum ViewPlace { Menu, MainMenu, Tool, Status }
 
     public class BarItemAppearance
     {
@@ -190,7 +190,7 @@ namespace DevExpress.XtraBars
         {
             if (ChildLinks != null)
             {
-                if (place == ViewPlace.Menu) return new ToolStripMenuItem();
+                if (place <= ViewPlace.MainMenu) return new ToolStripMenuItem();
                 return ShowsOwnClick ? (ToolStripItem)new ToolStripSplitButton() : new ToolStripDropDownButton();
             }
             return place == ViewPlace.Menu ? (ToolStripItem)new ToolStripMenuItem() : new ToolStripButton();
@@ -216,7 +216,7 @@ namespace DevExpress.XtraBars
         internal void UpdateViews()
         {
             foreach (var v in views.ToArray())
-                UpdateView(v, v.Owner is ToolStripDropDown || v.Owner is MenuStrip ? ViewPlace.Menu : v.Owner is StatusStrip ? ViewPlace.Status : ViewPlace.Tool);
+                UpdateView(v, v.Owner is ToolStripDropDown ? ViewPlace.Menu : v.Owner is MenuStrip ? ViewPlace.MainMenu : v.Owner is StatusStrip ? ViewPlace.Status : ViewPlace.Tool);
         }
 
         internal virtual void UpdateView(ToolStripItem view, ViewPlace place)
@@ -230,13 +230,14 @@ namespace DevExpress.XtraBars
             view.ToolTipText = string.IsNullOrEmpty(hint) ? null : hint;
             // Menus show glyph and caption; bars show the caption only for Caption and CaptionGlyph.
             if (Glyph == null || paintStyle == BarItemPaintStyle.Caption) view.DisplayStyle = ToolStripItemDisplayStyle.Text;
-            else if (paintStyle == BarItemPaintStyle.CaptionGlyph || place == ViewPlace.Menu) view.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText;
+            else if (paintStyle == BarItemPaintStyle.CaptionGlyph || place <= ViewPlace.MainMenu) view.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText;
             else view.DisplayStyle = ToolStripItemDisplayStyle.Image;
             if (view is ToolStripMenuItem mi)
             {
                 mi.ShortcutKeyDisplayString = shortcutText;
                 if (shortcut != null && ToolStripManager.IsValidShortcut(shortcut.Key)) mi.ShortcutKeys = shortcut.Key;
             }
+            view.Owner?.PerformLayout();
         }
     }
 
@@ -331,7 +332,7 @@ namespace DevExpress.XtraBars
     {
         internal override ToolStripItem NewView(ViewPlace place)
         {
-            var v = place == ViewPlace.Menu ? (ToolStripDropDownItem)new ToolStripMenuItem() : new ToolStripDropDownButton();
+            var v = place <= ViewPlace.MainMenu ? (ToolStripDropDownItem)new ToolStripMenuItem() : new ToolStripDropDownButton();
             v.DropDownItems.Add(new ToolStripSeparator());
             v.DropDownOpening += (s, e) =>
             {
@@ -474,7 +475,7 @@ namespace DevExpress.XtraBars
         internal bool IsStatusBar => Manager != null && Manager.StatusBar == this;
 
 
-        ViewPlace Place => IsMainMenu ? ViewPlace.Menu : IsStatusBar ? ViewPlace.Status : ViewPlace.Tool;
+        ViewPlace Place => IsMainMenu ? ViewPlace.MainMenu : IsStatusBar ? ViewPlace.Status : ViewPlace.Tool;
 
         // Creates this bar's strip (once), ready to be placed on the form.
         internal ToolStrip GetStrip()
