@@ -470,7 +470,7 @@ namespace DevExpress.XtraBars
         public BarOptions OptionsBar { get; } = new BarOptions();
         public BarItemLinkCollection ItemLinks { get; }
         public LinksInfo LinksPersistInfo { get; }
-        public bool Visible { get { return visible; } set { visible = value; if (strip != null) strip.Visible = value; } }
+        public bool Visible { get { return visible; } set { visible = value; if (strip != null) strip.Visible = value; (strip?.Parent as BarDockControl)?.Fit(); } }
         internal bool IsMainMenu => Manager != null && Manager.MainMenu == this;
         internal bool IsStatusBar => Manager != null && Manager.StatusBar == this;
 
@@ -485,6 +485,7 @@ namespace DevExpress.XtraBars
             strip.Text = Text;
             strip.Name = BarName;
             strip.Visible = visible;
+            strip.Tag = this;
             if (OptionsBar.MultiLine) strip.LayoutStyle = ToolStripLayoutStyle.Flow;
             if (DockStyle == BarDockStyle.Left || DockStyle == BarDockStyle.Right) strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow;
             Rebuild();
@@ -506,13 +507,13 @@ namespace DevExpress.XtraBars
             strip.Dock = vertical ? DockStyle.Left : DockStyle.Top;
             Controls.Add(strip);
             strip.SizeChanged += (s, e) => Fit();
-            strip.VisibleChanged += (s, e) => Fit();
             Fit();
         }
 
-        void Fit()
+        // The dock control takes the size of the strips of its visible bars.
+        internal void Fit()
         {
-            var shown = Controls.Cast<Control>().Where(c => c.Visible || !IsHandleCreated);
+            var shown = Controls.OfType<ToolStrip>().Where(c => (c.Tag as Bar)?.Visible ?? true);
             if (Dock == DockStyle.Left || Dock == DockStyle.Right) Width = shown.Sum(c => c.Width);
             else Height = shown.Sum(c => c.Height);
         }
