@@ -43,8 +43,8 @@ namespace DevExpress.Snap.Extensions.UI
     public class ToolboxRibbonPageGroup : RibbonPageGroup { }
     public class ViewFieldsRibbonPageGroup : RibbonPageGroup { }
     public class ViewRibbonPageGroup : RibbonPageGroup { }
-    public class FieldListDockPanel : Component { }
-    public class ReportExplorerDockPanel : Component { }
+    public class FieldListDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
+    public class ReportExplorerDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
 }
 
 namespace DevExpress.Snap.Extensions
@@ -57,7 +57,7 @@ namespace DevExpress.Snap.Extensions
         public void BeginInit() { }
         public void EndInit() { }
     }
-    public class SnapDockManager : Component { }
+    public class SnapDockManager : DevExpress.XtraBars.Docking.DockManager { }
     public class SnapDocumentManager : Component { }
 }
 

@@ -363,6 +363,7 @@ namespace DevExpress.XtraPrinting
         {
             if (GlobalFontSettings.FontResolver == null) GlobalFontSettings.FontResolver = new FontResolver();
             var pdf = new PdfDocument();
+            pdf.Options.CompressContentStreams = false;  // PDFsharp writes a broken compressed stream for a page with nothing on it
             if (Pages.Count == 0) AddPage();
             for (int i = 0; i < Pages.Count; i++)
             {

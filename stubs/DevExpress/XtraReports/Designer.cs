@@ -42,7 +42,7 @@ namespace DevExpress.XtraReports.UserDesigner
         public XRDesignBarManager() { }
         public XRDesignBarManager(IContainer container) { container?.Add(this); }
         public List<BarInfo> BarInfos { get; } = new List<BarInfo>();
-        public object DockManager { get; set; }
+        public XRDesignDockManager DockManager { get; set; }
         public RepositoryItem FontNameBox { get; set; }
         public BarEditItem FontNameEdit { get; set; }
         public RepositoryItem FontSizeBox { get; set; }
@@ -56,6 +56,19 @@ namespace DevExpress.XtraReports.UserDesigner
     }
 
     public class XRDesignPanelListener { public object DesignControl { get; set; } }
+
+    public class XRDesignDockManager : DevExpress.XtraBars.Docking.DockManager
+    {
+        public XRDesignDockManager() { }
+        public XRDesignDockManager(IContainer container) : base(container) { }
+    }
+    public class DesignControlContainer : DevExpress.XtraBars.Docking.ControlContainer { }
+    public class ErrorListDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
+    public class FieldListDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
+    public class GroupAndSortDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
+    public class PropertyGridDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
+    public class ReportExplorerDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
+    public class ReportGalleryDockPanel : DevExpress.XtraBars.Docking.DockPanel { }
 
     public class XRDesignMdiController : Component, ISupportInitialize
     {

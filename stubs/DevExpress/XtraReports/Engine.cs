@@ -30,8 +30,12 @@ namespace DevExpress.XtraReports.UI
                 name = name.Trim().TrimStart('[').TrimEnd(']');
                 var report = Engine.report;
                 if (name.StartsWith("Parameters.", StringComparison.OrdinalIgnoreCase)) return report.Parameters[name.Substring(11)]?.Value;
+                // a calculated field; one that names itself reads the row's field of that name
                 var calc = report.CalculatedFields.FirstOrDefault(f => string.Equals(f.Name, name, StringComparison.OrdinalIgnoreCase));
-                if (calc != null) return Expression.Evaluate(calc.Expression, this);
+                if (calc != null && Engine.calculating.Add(calc))
+                    try { return Expression.Evaluate(calc.Expression, this); }
+                    catch (Exception ex) when (Expression.IsEvaluationError(ex)) { return null; }  // as an expression binding that fails
+                    finally { Engine.calculating.Remove(calc); }
                 for (var c = this; c != null; c = c.Parent)
                     if (TryValue(c.Row, c.Base, name, out var v)) return v;
                 return null;
@@ -88,9 +92,10 @@ namespace DevExpress.XtraReports.UI
         float y, bottomLimit;
         bool pageHasBody, breakPending;
         readonly List<RowContext> pageRows = new List<RowContext>();
+        readonly HashSet<CalculatedField> calculating = new HashSet<CalculatedField>();
         readonly Dictionary<XtraReportBase, int[]> innermostGroupStarts = new Dictionary<XtraReportBase, int[]>();
         readonly List<(GroupHeaderBand band, RowContext ctx)> repeatedHeaders = new List<(GroupHeaderBand, RowContext)>();
-        int pageCountBeforeBand;
+        readonly Dictionary<Band, int> entries = new Dictionary<Band, int>();
 
         public ReportEngine(XtraReport report) { this.report = report; }
 
@@ -263,13 +268,14 @@ namespace DevExpress.XtraReports.UI
         {
             if (band == null || !band.Visible) return;
             band.Report.CurrentContext = ctx;
-            bool firstEntry = pageCountBeforeBand++ == 0;
+            entries.TryGetValue(band, out int entry); entries[band] = entry + 1;
+            bool firstEntry = entry == 0;
             if (breakPending || (pageHasBody && (band.PageBreak == PageBreak.BeforeBand || (band.PageBreak == PageBreak.BeforeBandExceptFirstEntry && !firstEntry))))
             { breakPending = false; FinishPage(ctx); NewPage(ctx); }
             var (bricks, h) = Layout(band, ctx, float.MaxValue);
             if (y + h > bottomLimit && pageHasBody) { FinishPage(ctx); NewPage(ctx); (bricks, h) = Layout(band, ctx, float.MaxValue); }  // again: page summaries restart
             Place(bricks, y);
-            y += h; pageHasBody = true;
+            y += h; pageHasBody |= h > 0;
             if (band.PageBreak == PageBreak.AfterBand || band.PageBreak == PageBreak.AfterBandExceptLastEntry) breakPending = true;
         }
 
@@ -458,7 +464,7 @@ namespace DevExpress.XtraReports.UI
                         ? Summarize(summary, ctx, r => Expression.Evaluate(e.Expression, r))
                         : Expression.Evaluate(e.Expression, Summed(ctx, summed ? summary.Running : (SummaryRunning?)null));
                 }
-                catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is InvalidOperationException || ex is OverflowException || ex is IndexOutOfRangeException || ex is DivideByZeroException) { v = null; }
+                catch (Exception ex) when (Expression.IsEvaluationError(ex)) { v = null; }
                 string prop = Property(c, e.PropertyName);
                 if (prop == "Text") { text = v; hasText = true; }
                 else props[prop] = v;

@@ -22,6 +22,9 @@ namespace DevExpress.XtraReports.UI
             return node(ctx);
         }
 
+        // What a bad expression or a value of the wrong kind throws; the control then shows nothing.
+        public static bool IsEvaluationError(Exception ex) => ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is InvalidOperationException || ex is OverflowException || ex is IndexOutOfRangeException || ex is DivideByZeroException;
+
         public static bool HasAggregate(string text) => text != null && System.Text.RegularExpressions.Regex.IsMatch(text, @"\b(sum[A-Z]\w*|Sum|Count|Avg|Min|Max)\s*\(", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
 
         public static bool Truth(object v)
