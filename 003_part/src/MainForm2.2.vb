@@ -94,7 +94,7 @@ Partial Public NotInheritable Class MainForm2
             If TextLength = 0 Then
                 Return text
             End If
-            Return Strings.Left(text, length)
+            Return Microsoft.VisualBasic.Strings.Left(text, length)
         Catch ex As Exception
             Return String.Empty
         End Try

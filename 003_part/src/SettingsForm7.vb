@@ -152,7 +152,7 @@ Public NotInheritable Class SettingsForm7
             ' The hidden DescriptionMemo stores the extra field as JSON. An empty memo gives
             ' Nothing, so FieldEdit is left unchanged. Malformed JSON raises an error and shows
             ' the alert.
-            Dim vitem As ContentHolder = Newtonsoft.Json.JsonConvert.DeserializeObject(Of ContentHolder)(DescriptionMemo.Text)
+            Dim vitem As PaymentGateway2.PosSettings2 = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(DescriptionMemo.Text)
             If vitem IsNot Nothing Then
                 FieldEdit.Text = vitem.FHMAS_ip
             End If
@@ -173,7 +173,7 @@ Public NotInheritable Class SettingsForm7
     End Function
     Private Sub Save_item()
         Try
-            Dim NewsModel As ContentHolder = New ContentHolder()
+            Dim NewsModel As PaymentGateway2.PosSettings2 = New PaymentGateway2.PosSettings2()
             NewsModel.FHMAS_ip = FieldEdit.Text
             DescriptionMemo.Text = JsonConvert.SerializeObject(NewsModel)
         Catch ex As Exception
