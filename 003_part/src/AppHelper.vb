@@ -21,6 +21,7 @@ Public NotInheritable Class AppHelper
     Public Shared HelpText As String
     Public Shared SupportText As String
     Public Shared FooterText As String
+    Public Shared BackupPassword As String
     Public Shared IsLicenseValid As Boolean = True
     Public Shared SelectedFilter As String = String.Empty
     Public Shared RetryCount As Integer = 0

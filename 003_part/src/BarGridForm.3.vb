@@ -261,7 +261,7 @@ Partial Public NotInheritable Class BarGridForm
             ' Deletion requires feature 215. Without it, the user sees the feature number and
             ' their user name, and nothing is changed.
             If MainMenuHelper.IsFeatureAllowed(215, CallerVerifier.GetString2(-1144254003)) = False Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 215 & CallerVerifier.GetString2(-1144108132) & AppHelper.UserName, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 215 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
             ' The default button is the second one (No), so pressing Enter does not confirm. No

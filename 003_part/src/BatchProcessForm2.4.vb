@@ -36,7 +36,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     Private Sub SaveRecord(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
             If Not MainMenuHelper.IsFeatureAllowed(4, CallerVerifier.GetString2(-1144254003)) = True Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 4 & CallerVerifier.GetString2(-1144108132) & AppHelper.AdminContact, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 4 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' ValidateAgainstRules returns True when a rule blocks the record, so True stops here.

@@ -151,7 +151,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                 If ValidateAgainstRules(_recordId) = True Then Return False
 
                 If MainMenuHelper.IsFeatureAllowed(4, "MAGE") = False Then
-                    XtraMessageBox.Show(TranslationModule.Translate("Pas de droit d'accès au module - Comptabilisation - ") & 4 & " " & AppHelper.UserName, TranslationModule.Translate("Comptabilisation"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate("Pas de droit d'accès au module - Comptabilisation - ") & 4 & " " & AppHelper.AppInfo, TranslationModule.Translate("Comptabilisation"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
 

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 End If
             Else
                 If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144247524)) Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 1 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppDetails, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 1 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return
                 End If
             End If

@@ -149,7 +149,7 @@ Partial Class DataBrowserForm
             ' Permission check for feature 8; when it is denied, the message shows the feature
             ' number and nothing is deleted.
             If Not MainMenuHelper.IsFeatureAllowed(8, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(8) & CallerVerifier.GetString2(-1144108132) & AppHelper.azee, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(8) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
             ' Button2 (No) is the default button, so pressing Enter does not delete; only Yes

@@ -99,7 +99,7 @@ Partial Public NotInheritable Class DataBrowserForm
             Else
                 ' Edits need the same feature 8 permission as new records.
                 If Not MainMenuHelper.IsFeatureAllowed(8, "Εντολή ημερήσια") Then
-                    XtraMessageBox.Show(TranslationModule.Translate("Απαγορεύεται η πρόσβαση στην εντολή: ") & CStr(8) & " (Ημερήσια) " & " " & AppHelper.AppTitle, TranslationModule.Translate("Προσοχή!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate("Απαγορεύεται η πρόσβαση στην εντολή: ") & CStr(8) & " (Ημερήσια) " & " " & AppHelper.AppInfo, TranslationModule.Translate("Προσοχή!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
 

@@ -171,7 +171,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub SaveChanges(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
             If Not MainMenuHelper.IsFeatureAllowed(2, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(2) & CallerVerifier.GetString2(-1144108132) & AppHelper.ContactInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(2) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' No is the default button, so pressing Enter does not delete. Only Yes goes on; No

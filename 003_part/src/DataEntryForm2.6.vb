@@ -124,7 +124,7 @@ Partial Public NotInheritable Class DataEntryForm2
             Else 'MODIFICA
 
                 If Not MainMenuHelper.IsFeatureAllowed(2, CallerVerifier.GetString2(-1144251491)) Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 2 & CallerVerifier.GetString2(-1144108132) & AppHelper.LicenseEdition, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 2 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
 

@@ -139,7 +139,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
             If Not MainMenuHelper.IsFeatureAllowed(3, CallerVerifier.GetString2(-1144254003)) Then
 
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 3 & CallerVerifier.GetString2(-1144108132) & AppHelper.ContactInfo _
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 3 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo _
                                         , TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Exit Sub

@@ -161,7 +161,7 @@ Partial Public NotInheritable Class DataEntryForm5
                         End If
                     Else
                         If MainMenuHelper.IsFeatureAllowed(3, CallerVerifier.GetString2(-1144251491)) = False Then
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(3) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppName, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(3) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Return False
                         End If
                         If HasUnsavedChanges() = False Then

@@ -243,7 +243,7 @@ Partial Public NotInheritable Class DataGridForm3
             ' Feature number 215 is also shown in the denial message, so both must change
             ' together.
             If Not MainMenuHelper.IsFeatureAllowed(215, CallerVerifier.GetString2(-1144254003)) Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(215) & CallerVerifier.GetString2(-1144108132) & AppHelper.AdminContact, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(215) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Exit Sub
             End If
             ' Button2 is the default, so pressing Enter answers No. Only Yes continues; No and

@@ -11,6 +11,44 @@ Public NotInheritable Class DatabaseHelper
     Public Shared BasePath As String
     Public Shared LineSeparator As String
     Public Shared ProfileType As Byte
+    ' Settings the program reads here; nothing in the source sets them.
+    Public Shared abrd As String
+    Public Shared abre As String
+    Public Shared ShopType As Integer
+    Public Shared SyncTarget As Integer
+    Public Shared PeriodLockMode As Integer
+    Public Shared SharedName As String
+    Public Shared SharedFolder As String
+    Public Shared TrackingMode As Integer
+    Public Shared ShopPlatform As Integer
+    Public Shared DocumentsFolder As String
+    Public Shared ServerRootPath As String
+    Public Shared Domain As String
+    Public Shared Tenant As String
+    Public Shared EntryMode As Integer
+    Public Shared DatabaseType As Integer
+    Public Shared ServerMode As Integer
+    Public Shared PathSeparator As String
+    Public Shared SyncMode As Integer
+    Public Shared LanguageIndex As Integer
+    Public Shared MiCategoriaPrestashop As String
+    Public Shared p_Sub_SubCarpetas As Integer
+    Public Shared ServerType As Integer
+    Public Shared ConnectionMode As Integer
+    Public Shared ServiceMode As Integer
+    Public Shared OnlineStoreType As Integer
+    Public Shared DocumentFolder As String
+    Public Shared DateIn As String
+    Public Shared abrc As Integer
+    Public Shared LocalRootPath As String
+    Public Shared ModuleId As Integer
+    Public Shared BuildingName As String
+    Public Shared RegionName As String
+    Public Shared SourceCode As String
+    Public Shared ImageFileFilter As String
+    Public Shared ActiveUser As Integer
+    Public Shared DownloadFolder As String
+    Public Shared LicenseLevel As Integer
     Shared Sub New()
         LineSeparator = CallerVerifier.GetString2(-1144142010)
         ProfileType = 1

@@ -319,7 +319,7 @@ Public NotInheritable Class EntryEditForm6
     Private Sub DeleteItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles deleteItem.ItemClick
         Try
             If Not MainMenuHelper.IsFeatureAllowed(9, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(9) & CallerVerifier.GetString2(-1144108132) & AppHelper.CurrentUser, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(9) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 
@@ -431,7 +431,7 @@ Public NotInheritable Class EntryEditForm6
             End If
 
             If Not MainMenuHelper.IsFeatureAllowed(9, CallerVerifier.GetString2(-1144251491)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(9) & CallerVerifier.GetString2(-1144108132) & AppHelper.CurrentModule, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(9) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
 

@@ -184,7 +184,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             ' Without right 1, the user sees a stop message that includes the user name, and
             ' nothing else runs.
-            If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144254003)) Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(1) & CallerVerifier.GetString2(-1144108132) & AppHelper.CurrentUserName, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Stop) : Exit Sub
+            If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144254003)) Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(1) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Stop) : Exit Sub
             ' The default button is the second one, so pressing Enter does not confirm. Only an
             ' explicit Yes continues; No and Cancel both leave.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then Exit Sub

@@ -159,7 +159,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 End If
                 'controllo accessi
                 If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144247524)) Then
-                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(1) + CallerVerifier.GetString2(-1144108132) & AppHelper.AccessNote, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK,
+                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(1) + CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK,
                                                                MessageBoxIcon.Error)
                     Return False
                 End If
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
                 'devo solo inserire le modifiche alle testate (se occorre) e inserire le nuove righe
                 If MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144251491)) = False Then
-                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(1) + CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(AppHelper.AccessNoteKey), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
+                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(1) + CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(AppHelper.AppInfo), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
                                                                MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If

@@ -28,7 +28,7 @@ Public Class FileListForm
                 XtraMessageBox.Show(TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmMzR0pObQ==")) & 190 & Base64Decode("InZ1TWlTa1NhMzdCczBBPT0iKSAmIGFmaS5henRlIFZCLm5ld0xpbmUgJiAiIiAmIGFhdy5jb2ZhKCJzdk90dm90dw0utsyYPi") & AppHelper.AppInfo, TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmM=")), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Me.Close()
             End If
-            If MainMenuHelper.StateCode = 784512 And FormLauncher.ActiveFilter(7) = Base64Decode("bHF4M0huNVRjNWZidkxKWnj70Q==") Then
+            If MainMenuHelper.SentinelValue = 784512 And FormLauncher.ActiveFilter(7) = Base64Decode("bHF4M0huNVRjNWZidkxKWnj70Q==") Then
                 XtraMessageBox.Show(TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmNXNzFUTGxjTVFSVk9TalVnNjdZJks1OQ__")), TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmM=")), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Me.Close()
             End If

@@ -309,7 +309,7 @@ Partial Public NotInheritable Class FilterForm
     Private Sub ConfirmDelete(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             If (Not MainMenuHelper.IsFeatureAllowed(238, CallerVerifier.GetString2(-1144254003))) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + "238" + " - " + AppHelper.DeleteAccessInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + "238" + " - " + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' Only Yes deletes. No, Cancel and Enter (Button2) leave the record unchanged.

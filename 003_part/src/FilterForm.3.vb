@@ -63,7 +63,7 @@ Partial Public NotInheritable Class FilterForm
                 End If
             Else
                 If MainMenuHelper.IsFeatureAllowed(238, CallerVerifier.GetString2(-1144251491)) = False Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 238 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppDetails, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 238 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
 

@@ -313,7 +313,7 @@ Public NotInheritable Class GridBrowserForm5
             ' The licence is checked again here, so an expired licence blocks deletion even after
             ' the form has opened.
             If Not AppHelper.IsLicenseValid Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vl5Fc2Nwe0ACQQ==") & "EidZTWZsYw==" & AppHelper.MaxProduction, TranslationModule.Translate("Vl5Fc2Nwe0g="), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate("Vl5Fc2Nwe0ACQQ==") & "EidZTWZsYw==" & AppHelper.AppInfo, TranslationModule.Translate("Vl5Fc2Nwe0g="), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
 

@@ -262,7 +262,7 @@ Public Class GridViewForm
     Private Sub ContextProcessItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextProcessItem.Click
         Try
             If Not MainMenuHelper.IsFeatureAllowed(4, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(222) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppDetails, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(222) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' Button2 (No) is the default, so pressing Enter alone does not start the batch.

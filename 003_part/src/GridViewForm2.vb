@@ -199,7 +199,7 @@ Public NotInheritable Class GridViewForm2
             ' The batch action needs permission 5 and stops before asking for confirmation when it
             ' is missing.
             If Not MainMenuHelper.IsFeatureAllowed(5, "VH Amele Tanımlama") Then
-                XtraMessageBox.Show(TranslationModule.Translate("Bu Sayfa İçin Yetkiniz Bulunmuyor. Yetki No: ") & 5 & vbCrLf & "Yetki Kontrol Tarihi: " & AppHelper.azee, TranslationModule.Translate("Atlas Bilgi Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate("Bu Sayfa İçin Yetkiniz Bulunmuyor. Yetki No: ") & 5 & vbCrLf & "Yetki Kontrol Tarihi: " & AppHelper.AppInfo, TranslationModule.Translate("Atlas Bilgi Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 

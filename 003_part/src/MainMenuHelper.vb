@@ -51,6 +51,27 @@ Public NotInheritable Class MainMenuHelper
     Public Shared SectionTitles As New List(Of String)
     Public Shared SectionTable As New DataTable
     Public Shared IsConfigured As Boolean = False
+    ' Flags and texts the program reads here; nothing in the source sets them.
+    Public Shared axve As Boolean
+    Public Shared DatabaseProvider As String
+    Public Shared UseGridSource As Boolean
+    Public Shared DisplayFlag As Boolean
+    Public Shared IsEditAllowed As Boolean
+    Public Shared UseDisplayNames As Boolean
+    Public Shared PolicyEnabled As Boolean
+    Public Shared IsSimpleMode As Boolean
+    Public Shared DefaultFlag As Boolean
+    Public Shared ShowInvest As Boolean
+    Public Shared UseUserData As Boolean
+    Public Shared LogBuffer As String
+    Public Shared LoginFlag As Boolean
+    Public Shared NameColumnEditable As Boolean
+    Public Shared licenza_operat As String
+    Public Shared AllowInlineEdit As Boolean
+    Public Shared IsFieldEditRestricted As Boolean
+    Public Shared PrimaryDisplayEnabled As Boolean
+    Public Shared UseCodePrefix As Boolean
+    Public Shared UseBranchFilter As Boolean
     Public Shared StatusText As String = String.Empty
     Public Shared MaxSeats As Integer
     Public Shared DaysRemaining As Integer

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 If entryText24.Text.Trim.Length = 0 Then
                     Exit Sub
                 End If
-                If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(0)) = CallerVerifier.GetString2(-1144099316) Then
+                If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(0)) = CallerVerifier.GetString2(-1144099316) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143023683)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If

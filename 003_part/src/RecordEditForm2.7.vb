@@ -295,7 +295,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' Feature 7 is checked before anything else. Without it the user sees the edition
             ' message and nothing is deleted.
             If Not MainMenuHelper.IsFeatureAllowed(7, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 7 & CallerVerifier.GetString2(-1144108132) & AppHelper.EditionName, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 7 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
 

@@ -207,7 +207,7 @@ Partial Public NotInheritable Class RecordEditForm2
             Else
 
                 If Not MainMenuHelper.IsFeatureAllowed(7, "KTHIM") Then
-                    XtraMessageBox.Show(TranslationModule.Translate("Nuk kini te drejte per te rikthyer prodhimin, verifikoni te drejtat tregtare.") & 7 & "" & AppHelper.AppDetails, TranslationModule.Translate("Lidhje !"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
+                    XtraMessageBox.Show(TranslationModule.Translate("Nuk kini te drejte per te rikthyer prodhimin, verifikoni te drejtat tregtare.") & 7 & "" & AppHelper.AppInfo, TranslationModule.Translate("Lidhje !"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                 End If
 
                 If DataAccess.IsDirty Then

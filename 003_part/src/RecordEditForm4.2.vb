@@ -253,7 +253,7 @@ Partial Public NotInheritable Class RecordEditForm4
             ' The same feature 300 check as on load, but here it blocks only the deletion and
             ' leaves the window open.
             If MainMenuHelper.IsFeatureAllowed(300, CallerVerifier.GetString2(-1144254003)) = False Then
-                XtraMessageBox.Show(TranslationModule.Translate("lisans sınır aşımı") & 300 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfoDetail, TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate("lisans sınır aşımı") & 300 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' The default is the second button, so pressing Enter does not confirm the deletion.

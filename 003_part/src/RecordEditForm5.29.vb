@@ -228,7 +228,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
             Else
                 If Not MainMenuHelper.IsFeatureAllowed(6, CallerVerifier.GetString2(-1144251491)) Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 6 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppVersionInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 6 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Return False
                 End If
                 ' A True result means a duplicate was found, and the save stops.

@@ -97,7 +97,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Async Sub OnTransferItemClick(sender As Object, e As ItemClickEventArgs)
         Try
             If Not MainMenuHelper.IsFeatureAllowed(6, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate($"No tiene permisos para ejecutar la opción en el menú ") + CStr(6) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppTitle, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate($"No tiene permisos para ejecutar la opción en el menú ") + CStr(6) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
             If ValidateDuplicateCode(_selectedId) Then Return

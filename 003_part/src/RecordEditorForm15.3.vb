@@ -72,7 +72,7 @@ Partial Public NotInheritable Class RecordEditorForm15
                 Exit Sub
             End If
             If MainMenuHelper.IsFeatureAllowed(93, CallerVerifier.GetString2(-1144251491)) = False Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non hai i permessi sufficienti per accedere al modulo Codice ") & 93 & " - " & AppHelper.CompanyName, TranslationModule.Translate("Attenzione!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non hai i permessi sufficienti per accedere al modulo Codice ") & 93 & " - " & AppHelper.AppInfo, TranslationModule.Translate("Attenzione!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         Try
             Try
                 If MainMenuHelper.IsFeatureAllowed(93, CallerVerifier.GetString2(-1144251491)) = False Then
-                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non hai i permessi sufficienti per accedere al modulo Codice ") & 93 & " - " & AppHelper.CompanyName, TranslationModule.Translate("Attenzione!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non hai i permessi sufficienti per accedere al modulo Codice ") & 93 & " - " & AppHelper.AppInfo, TranslationModule.Translate("Attenzione!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Try
                 End If
                 If _recordId > 0 Then

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             ' Feature 93 gates this action; without the right the user gets an error naming the
             ' feature and nothing runs.
             If Not MainMenuHelper.IsFeatureAllowed(93, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 93 & CallerVerifier.GetString2(-1144108132) & AppHelper.fsSys007, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 93 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             ' Same feature 93 right as the batch update, but checked with its own key for the
             ' report.
             If Not MainMenuHelper.IsFeatureAllowed(93, CallerVerifier.GetString2(-1144251491)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 93 & CallerVerifier.GetString2(-1144108132) & AppHelper.AccessDeniedHint, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 93 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 

@@ -264,7 +264,7 @@ Partial Public NotInheritable Class RecordEditorForm2
 			' Deleting is checked against its own feature permission, separate from the one
 			' checked when the form loads.
 			If Not (MainMenuHelper.IsFeatureAllowed(roleId, CallerVerifier.GetString2(-1144254003))) Then
-				DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & roleId & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfoText, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+				DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & roleId & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 				Return
 			End If
 			' Only an explicit Yes deletes; No, Cancel and closing the box all return.

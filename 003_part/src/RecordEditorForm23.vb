@@ -181,7 +181,7 @@ Public Class RecordEditorForm23
             ' Permission is checked on every call, because this path is reached from the toolbar,
             ' the context menu and the Delete key.
             If Not MainMenuHelper.IsFeatureAllowed(dicesleme, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(AppHelper.AccessDeniedInfo, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(AppHelper.AppInfo, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 

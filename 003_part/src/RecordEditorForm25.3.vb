@@ -159,7 +159,7 @@ Partial Public NotInheritable Class RecordEditorForm25
     Private Sub DeleteItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
             If Not MainMenuHelper.IsFeatureAllowed(5, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(5) & CallerVerifier.GetString2(-1144108132) & AppHelper.DeletePermissionText, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(5) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 Return False
             End If
             If Not MainMenuHelper.IsFeatureAllowed(5, CallerVerifier.GetString2(-1144251491)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(5) & CallerVerifier.GetString2(-1144108132) & AppHelper.EditPermissionText, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(5) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
             If DataAccess.IsDirty Then
@@ -408,7 +408,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 End If
             Else
                 If Not MainMenuHelper.IsFeatureAllowed(5, CallerVerifier.GetString2(-1144251491)) Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(5) & CallerVerifier.GetString2(-1144108132) & AppHelper.EditPermissionText, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(5) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
                 If Not _isDirty Then

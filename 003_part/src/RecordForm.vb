@@ -421,7 +421,7 @@ Public NotInheritable Class RecordForm
 
             ' Delete needs its own right, separate from the new-record and edit rights.
             If Not MainMenuHelper.IsFeatureAllowed(159, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 159 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppSummary, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 159 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
 
@@ -580,7 +580,7 @@ Public NotInheritable Class RecordForm
             Else
 
                 If Not MainMenuHelper.IsFeatureAllowed(159, CallerVerifier.GetString2(-1144251491)) Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 159 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppDetails, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 159 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
 

@@ -405,7 +405,7 @@ Public NotInheritable Class RecordForm3
             ' The delete right is checked before the confirmation, so a user without it is never
             ' asked.
             If Not MainMenuHelper.IsFeatureAllowed(8, CallerVerifier.GetString2(-1144254003)) Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 8 & CallerVerifier.GetString2(-1144108132) & AppHelper.DeleteInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Hand)
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 8 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Hand)
 
                 Exit Sub
             End If
@@ -545,7 +545,7 @@ Public NotInheritable Class RecordForm3
             Else
 
                 If Not MainMenuHelper.IsFeatureAllowed(8, CallerVerifier.GetString2(-1144251491)) Then
-                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 8 & CallerVerifier.GetString2(-1144108132) & AppHelper.EditInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Hand)
+                    DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 8 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Hand)
                     Return False
                 End If
 

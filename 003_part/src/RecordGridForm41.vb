@@ -247,7 +247,7 @@ Public NotInheritable Class RecordGridForm41
     Try
       ' The permission check for feature 7 runs before any confirmation is shown.
       If Not MainMenuHelper.IsFeatureAllowed(7, CallerVerifier.GetString2(-1144254003)) Then
-        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 7 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfoAlt, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 7 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Return
       End If
       ' Button2 (No) is the default, so pressing Enter does not delete. Only Yes proceeds, and

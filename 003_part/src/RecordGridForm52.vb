@@ -261,7 +261,7 @@ Partial Public NotInheritable Class RecordGridForm52
     Private Sub subtvb_Delete(sender As Object, e As EventArgs) Handles ContextRefreshItem.Click
         Try
             If Not MainMenuHelper.IsFeatureAllowed(220, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate("CHECK_2001") & 220 & " sai!" & vbCrLf & AppHelper.SupportInfo, TranslationModule.Translate("GLOBAL_TITLE_WARNING"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate("CHECK_2001") & 220 & " sai!" & vbCrLf & AppHelper.AppInfo, TranslationModule.Translate("GLOBAL_TITLE_WARNING"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             Dim ListStr As New List(Of String)

@@ -260,7 +260,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
     Private Sub ContextDeleteMenuItem_Click(sender As Object, e As EventArgs) Handles ContextDeleteMenuItem.Click
         Try
             If Not MainMenuHelper.IsFeatureAllowed(2, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 219 & CallerVerifier.GetString2(-1144108132) & AppHelper.ContactInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 219 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
             Dim lst As New List(Of String)

@@ -256,7 +256,7 @@ Public NotInheritable Class RecordListForm8
             ' This permission is checked per action, with feature 5, separately from the check
             ' made on Load.
             If Not MainMenuHelper.IsFeatureAllowed(5, "SUSPENDER_REGISTROS") Then
-                XtraMessageBox.Show(TranslationModule.Translate("No tiene permiso para esta opción ") & CStr(230) & " - " & AppHelper.AppTitle, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate("No tiene permiso para esta opción ") & CStr(230) & " - " & AppHelper.AppInfo, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
 

@@ -362,7 +362,7 @@ Public NotInheritable Class RecordsForm6
         Try
 
             If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144254003)) Then
-                XtraMessageBox.Show(TranslationModule.Translate("Access Denied: You do not have permission to view") & CStr(218) & " - " & AppHelper.AdminContact, TranslationModule.Translate("Access Denied"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(TranslationModule.Translate("Access Denied: You do not have permission to view") & CStr(218) & " - " & AppHelper.AppInfo, TranslationModule.Translate("Access Denied"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
 

@@ -79,7 +79,7 @@ Public NotInheritable Class ReportDateRangeForm
                 XtraMessageBox.Show(TranslationModule.Translate("") & 132 & "." & vbCrLf & AppHelper.AppInfo, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "0" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "0" Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
@@ -130,7 +130,7 @@ Public NotInheritable Class ReportDateRangeForm
 
 
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "0" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "0" Then
                 SearchTextEdit.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "")
             Else
                 SearchGroup.Visible = False
@@ -258,7 +258,7 @@ Public NotInheritable Class ReportDateRangeForm
             ds.Tables.Add(DataAccess2.FillDataTable(ReportExporter.GetStatusText(), "").Copy())
             ds = DataAccess2.AddRelation(ds, ds.Tables(""), ds.Tables(""), "", "", False, "")
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "0" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "0" Then
                 Dim rpt As XtraReport = GridHelper.LoadReportLayout(SearchTextEdit.Text, False)
                 If rpt IsNot Nothing Then
                     rpt.Parameters("").Value = FromDateEdit.EditValue

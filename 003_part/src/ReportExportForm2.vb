@@ -14,7 +14,7 @@ Public Class ReportExportForm2
                 XtraMessageBox.Show(TranslationModule.Translate("権限がありません。操作権限を取得したい場合は、管理者から権限をもらってください。" + vbCrLf + "/m ") & 191 & (" モジュールの操作に対して許可されていません。" & vbCrLf) & AppHelper.AppInfo, TranslationModule.Translate("エラー"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            If MainMenuHelper.StateCode = 784512 And FormLauncher.ActiveFilter(7) = "141" Then
+            If MainMenuHelper.SentinelValue = 784512 And FormLauncher.ActiveFilter(7) = "141" Then
                 XtraMessageBox.Show(TranslationModule.Translate("あなたは無料会員のため、この機能を利用できません。"), TranslationModule.Translate("エラー"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If

@@ -45,7 +45,7 @@ Public NotInheritable Class ReportFilterForm10
             Me.MinValueEdit.EditValue = DataAccess2.ExecuteScalarDecimal(BuildMinValueQuery())
             Me.MaxValueEdit.EditValue = DataAccess2.ExecuteScalarDecimal(BuildMaxValueQuery())
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 Me.ReportNameEdit.Text = CStr(DataAccess.RegistryStore.GetValue("Pip", AppHelper.CombinePathSegments(MainMenuHelper.UserName, CallerVerifier.GetString2(-1142312884))))
             Else
                 Me.ReportGroup.Visible = False
@@ -74,7 +74,7 @@ Public NotInheritable Class ReportFilterForm10
             ds.Tables.Add(df.Copy)
 
             ds.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), CallerVerifier.GetString2(-1144106252)).Copy)
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 xtr = GridHelper.LoadReportLayout(Me.ReportNameEdit.Text, False)
                 If xtr IsNot Nothing Then
                     xtr.DataSource = ds

@@ -96,7 +96,7 @@ Public NotInheritable Class ReportFilterForm13
                                   TranslationModule.Translate("Notifica all'utente"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
                 End If
-                If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "NO" Then
+                If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "NO" Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(
                     TranslationModule.Translate("Accesso non consentito, consultare il manuale uso del programma al paragrafo consensi accesso"),
                                TranslationModule.Translate("Notifica all'utente"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -149,7 +149,7 @@ Public NotInheritable Class ReportFilterForm13
                 CategoryCombo.RefreshEditValue()
 
                 '***************************************
-                If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "NO" Then
+                If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "NO" Then
                     FilterTextEdit.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "DESCRIZIONE")
                 Else
                     ExtraOptionsGroup.Visible = False
@@ -312,7 +312,7 @@ Public NotInheritable Class ReportFilterForm13
                 ' This is the same StateCode and ActiveFilter(5) test that Load uses to keep
                 ' ExtraOptionsGroup visible, so FilterTextEdit is read only when the user could
                 ' see it.
-                If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "NO" Then
+                If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "NO" Then
                     Dim customReport As XtraReport
                     customReport = GridHelper.LoadReportLayout(FilterTextEdit.Text, False)
                     ' If no layout loads, nothing is previewed and no message is shown.

@@ -22,7 +22,7 @@ Public NotInheritable Class ReportFilterForm14
                 Me.Close()
             End If
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "" Then
                 XtraMessageBox.Show(TranslationModule.Translate("Η εκτύπωση δεν απαιτείται"), TranslationModule.Translate("~"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
@@ -33,7 +33,7 @@ Public NotInheritable Class ReportFilterForm14
 
             ' Same condition as in ShowPreviewClick. The layout path in SearchText is used only on
             ' that branch, so the search group is shown only then.
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
                 SearchText.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "AllCheck.Text")
             Else
                 SearchGroup.Visible = False
@@ -225,7 +225,7 @@ Public NotInheritable Class ReportFilterForm14
                 myDs.Tables.Add(ItemsTable.Copy)
                 myDs.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), "OtherTblName").Copy)
 
-                If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
+                If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
                     ' If LoadReportLayout returns Nothing, nothing is shown and no message
                     ' appears.
                     ReportObject = GridHelper.LoadReportLayout(SearchText.Text, False)

@@ -72,7 +72,7 @@ Public NotInheritable Class ReportFilterForm2
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("The Library ") & CStr(170) & " Not find. Call the Manager " & AppHelper.AppInfo, TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "AZURE" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(7)) = "AZURE" Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("It's not the Bluebird Customer."), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
@@ -116,7 +116,7 @@ Public NotInheritable Class ReportFilterForm2
 
             If attr_Prodotto.Length > 0 Then PageSelector.EditValue = attr_Prodotto Else PageSelector.CheckAll()
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "AZURE" Then StatusEdit.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, CallerVerifier.GetString2(-1142225521)) Else FooterGroup.Visible = False
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "AZURE" Then StatusEdit.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, CallerVerifier.GetString2(-1142225521)) Else FooterGroup.Visible = False
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -159,7 +159,7 @@ Public NotInheritable Class ReportFilterForm2
             Ds_Report.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), CallerVerifier.GetString2(-1144106252)).Copy)
 
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "AZURE" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "AZURE" Then
 
                 Dim Report As XtraReport = GridHelper.LoadReportLayout(StatusEdit.Text, False)
 

@@ -16,7 +16,7 @@ Public NotInheritable Class ReportOptionsForm2
             'Seteamos un rango de fechas por defecto
             Call ResetButton_Click(Nothing, Nothing)
             'Obtenemos el path por defecto para guardar
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
                 ' PrintButton_Click repeats this condition to choose the layout loaded from
                 ' SearchTextEdit.Text. When the condition is false, the folder group is hidden and
                 ' the built-in DetailedSalesReport is used.
@@ -174,7 +174,7 @@ Public NotInheritable Class ReportOptionsForm2
             ' settings summary goes second.
             ds.Tables.Add(t.Copy())
             ds.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary, "rmmo").Copy)
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = "" Then
                 Dim report As XtraReport = GridHelper.LoadReportLayout(Me.SearchTextEdit.Text, False)
                 ' If no layout is found at that path, nothing is previewed and no access is
                 ' logged.

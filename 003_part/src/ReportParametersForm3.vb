@@ -55,7 +55,7 @@ Public NotInheritable Class ReportParametersForm3
                 OpenPickerButton.TabIndex = 0
             End If
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 txtVorlage.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "Lieferschein Systemberater")
             Else
                 FilterGroup.Visible = False
@@ -238,7 +238,7 @@ Public NotInheritable Class ReportParametersForm3
             ds = DataAccess2.AddRelation(ds, ds.Tables("Nummernlauf"), ds.Tables("Buchung"), "lskey", "re_kd", False, CallerVerifier.GetString2(-1142495008))
             ds = DataAccess2.AddRelation(ds, ds.Tables("Nummernlauf"), ds.Tables("BuchungZ1"), "lskey", "re_kd", False, "BuchungZ2")
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 report = GridHelper.LoadReportLayout(txtVorlage.Text, False)
 
                 If Not report Is Nothing Then

@@ -172,7 +172,7 @@ Public NotInheritable Class ReportParametersForm6
             RegionCombo.CheckAll()
 
             'auslesen der Vorlage und anzeigen des Vorlagennamens
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 SearchText.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, CallerVerifier.GetString2(-1142196968))
             Else
                 FilterGroup.Visible = False
@@ -200,7 +200,7 @@ Public NotInheritable Class ReportParametersForm6
                 Exit Sub
             End If
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 Dim xtr As XtraReport
                 xtr = GridHelper.LoadReportLayout(SearchText.Text, False)
 
@@ -760,7 +760,7 @@ Public NotInheritable Class ReportParametersForm6
 
             DB = GetAuftragsSpalten()
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
 
                 Dim xtr As XtraReport
                 xtr = GridHelper.LoadReportLayout(CallerVerifier.GetString2(-1142225763), True)

@@ -13,6 +13,44 @@ Public NotInheritable Class TableLoader
     Public Shared PrintTable As New DataTable, PrintDetailTable As New DataTable, ScanTable As New DataTable, ScanDetailTable As New DataTable,
         PickTable As New DataTable, PickDetailTable As New DataTable, ProductTable As DataTable, LinkedTable As DataTable, ListTable As DataTable, SettingsTable As DataTable,
         OrderTable As DataTable, DetailTable As DataTable, KeyedTable As DataTable, BasicTable As DataTable, ExtraTable As DataTable
+    ' The tables the forms read and fill under their own names.
+    Public Shared BarcodeTable As New DataTable
+    Public Shared BarcodeFormatTable As New DataTable
+    Public Shared PendingRows As New DataTable
+    Public Shared RecordTable As New DataTable
+    Public Shared LookupTable As New DataTable
+    Public Shared CustomerTable As DataTable
+    Public Shared TaxRateTable As DataTable
+    Public Shared AllocationTable As New DataTable
+    Public Shared ItemTable As New DataTable
+    Public Shared BundleNoteTable As New DataTable
+    Public Shared veriKumesiAH As DataTable
+    Public Shared veriKumesiMOBISATIS As DataTable
+    Public Shared ContactTable As New DataTable
+    Public Shared RateTable As New DataTable
+    Public Shared PriceTable As New DataTable
+    Public Shared PaymentMethodTable As New DataTable
+    Public Shared SaleRowTable As New DataTable
+    Public Shared ItemsTable As DataTable
+    Public Shared LocationTable As New DataTable
+    Public Shared SourceTable As New DataTable
+    Public Shared PaymentMethods As New DataTable
+    Public Shared UsersTable As New DataTable
+    Public Shared CurrentTable As New DataTable
+    Public Shared ActiveTable As New DataTable
+    Public Shared LoadedRows As New DataTable
+    Public Shared DetailNotesTable As New DataTable
+    Public Shared FixedComponentsTable As New DataTable
+    Public Shared ServicesTable As New DataTable
+    Public Shared PosSettingsTable As New DataTable
+    Public Shared bsem As New DataTable
+    Public Shared ClassTable As New DataTable
+    Public Shared DetailsTable As New DataTable
+    Public Shared ScriptTable As New DataTable
+    Public Shared LinkTable As New DataTable
+    Public Shared PrimaryTable As New DataTable
+    Public Shared SecondaryTable As New DataTable
+    Public Shared AllocationsTable As New DataTable
 
     ' The imported CallerVerifier.GetString2, named here so that the unqualified calls below
     ' don't also find the resource module's GetString2().
