@@ -64,16 +64,34 @@ Partial Public NotInheritable Class AppHost
         Return My.Forms.SettingsForm
     End Function
 
-    Friend Shared Function AboutForm() As AboutForm2
-        Return My.Forms.AboutForm2
+    Friend Shared Function AboutForm() As AboutForm
+        Return My.Forms.AboutForm
     End Function
 
     Friend Shared Function GetAboutForm() As AboutForm2
         Return My.Forms.AboutForm2
     End Function
 
-    Friend Shared Function ActivationForm() As ActivationForm
-        Return CType(Instance(NameOf(ActivationForm), Function() New ActivationForm()), ActivationForm)
+    Friend Shared Function DetailForm() As DetailForm
+        Return CType(Instance(NameOf(DetailForm), Function() New DetailForm()), DetailForm)
+    End Function
+
+    ' These open under the same ActivateOwnedForm key as the settings window.
+    Friend Shared Function GetSetupForm() As SettingsForm
+        Return My.Forms.SettingsForm
+    End Function
+
+    Friend Shared Function covd() As SettingsForm
+        Return My.Forms.SettingsForm
+    End Function
+
+    ' These open under the key that OptionsForm2 carries as its Name.
+    Friend Shared Function ActivationForm() As OptionsForm2
+        Return My.Forms.OptionsForm2
+    End Function
+
+    Friend Shared Function corv() As OptionsForm2
+        Return My.Forms.OptionsForm2
     End Function
 
     Friend Shared Function AlertLocatedForm() As Form
@@ -122,10 +140,6 @@ Partial Public NotInheritable Class AppHost
 
     Friend Shared Function CurrentChildForm() As Form
         Return Plain(NameOf(CurrentChildForm))
-    End Function
-
-    Friend Shared Function DetailForm() As Form
-        Return Plain(NameOf(DetailForm))
     End Function
 
     Friend Shared Function FirstRegisteredForm() As Form
@@ -282,10 +296,6 @@ Partial Public NotInheritable Class AppHost
 
     Friend Shared Function GetSecondaryWindow() As Form
         Return Plain(NameOf(GetSecondaryWindow))
-    End Function
-
-    Friend Shared Function GetSetupForm() As Form
-        Return Plain(NameOf(GetSetupForm))
     End Function
 
     Friend Shared Function GetSeventhWindow() As Form
@@ -580,10 +590,6 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coro))
     End Function
 
-    Friend Shared Function corv() As Form
-        Return Plain(NameOf(corv))
-    End Function
-
     Friend Shared Function corw() As Form
         Return Plain(NameOf(corw))
     End Function
@@ -666,10 +672,6 @@ Partial Public NotInheritable Class AppHost
 
     Friend Shared Function covc() As Form
         Return Plain(NameOf(covc))
-    End Function
-
-    Friend Shared Function covd() As Form
-        Return Plain(NameOf(covd))
     End Function
 
     Friend Shared Function cove() As Form

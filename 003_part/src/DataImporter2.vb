@@ -163,7 +163,7 @@ Partial Public NotInheritable Class DataImporter2
             'ダウンロード
             '***********************
             '親プログレスウィンドウ呼出
-            SplashScreenManager.ShowForm(My.Forms.fAutoUpdater, GetType(WaitForm), True, True,
+            SplashScreenManager.ShowForm(My.Forms.FileSyncForm, GetType(WaitForm), True, True,
                                          False)
             '情報を取得
             If Not lboxAuDescription Is Nothing Then

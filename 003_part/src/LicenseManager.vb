@@ -1604,7 +1604,7 @@ Public NotInheritable Class LicenseManager
             ' 2. Εμφάνιση του μηνύματος
             Dim text As String = title & CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1144160436)) & detail & Environment.NewLine & TranslationModule.Translate(CallerVerifier.GetString2(-1141929754))
             If FormLauncher.ActivateOwnedForm(AppHost.AppHost.AppHost(), CallerVerifier.GetString2(-1143180057)) = False Then
-                Dim notice As New NoticeForm(text)
+                Dim notice As New MessageForm(text)
                 AppHost.AppHost.AppHost().AddOwnedForm(notice)
                 notice.ShowDialog()
             End If
@@ -2550,7 +2550,7 @@ Public NotInheritable Class LicenseManager
             Dim message As String
             Dim isOnline As Boolean
             Dim currentVersion As String
-            Dim reminderForm, messageForm As NoticeForm2
+            Dim reminderForm, messageForm As MessageForm
             Dim failure As Exception
 
             Try
@@ -2622,7 +2622,7 @@ Public NotInheritable Class LicenseManager
                 If DataAccess.IsSetupDone Then
                     If daysLeft > 0 And daysLeft < 30 Then
                         Dim reminderText As String = CallerVerifier.GetString2(-1141927453) & (30 - daysLeft).ToString & CallerVerifier.GetString2(-1141927600)
-                        reminderForm = New NoticeForm2(reminderText)
+                        reminderForm = New MessageForm(reminderText)
                         owner.AddOwnedForm(reminderForm)
                         reminderForm.ShowDialog()
                     ElseIf daysLeft > 30 Then
@@ -2635,7 +2635,7 @@ Public NotInheritable Class LicenseManager
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144340446), True) = False Then
                         GridHelper.ShowErrorAlert(message, 12000)
                     Else
-                        messageForm = New NoticeForm2(message)
+                        messageForm = New MessageForm(message)
                         owner.AddOwnedForm(messageForm)
                         messageForm.ShowDialog()
                     End If

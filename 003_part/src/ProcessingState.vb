@@ -84,15 +84,15 @@ Public NotInheritable Class ProcessingState
 
             Select Case mode
                 Case 1
-                    CurrentForm = My.Forms.AboutForm2
-                    ServiceRegistry.SetSlot02(My.Forms.AboutForm2)
+                    CurrentForm = My.Forms.AboutForm
+                    ServiceRegistry.SetSlot02(My.Forms.AboutForm)
                 Case 2
                     CurrentForm = My.Forms.InfoDialog
                     ServiceRegistry.SetSlot03(My.Forms.InfoDialog)
                 ' Any other mode uses AboutForm without registering it in a slot and loads no
                 ' picture.
                 Case Else
-                    CurrentForm = My.Forms.AboutForm2
+                    CurrentForm = My.Forms.AboutForm
             End Select
 
             CurrentForm.Tag = mode
@@ -157,12 +157,12 @@ Public NotInheritable Class ProcessingState
             If Not firstExists And Not secondExists Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142988018)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143481793)) Then
-                    My.Forms.AppHost.AddOwnedForm(My.Forms.SetupForm)
-                    My.Forms.SetupForm.Show()
+                    My.Forms.AppHost.AddOwnedForm(My.Forms.SettingsForm)
+                    My.Forms.SettingsForm.Show()
                 End If
             ElseIf firstExists And secondExists Then
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
-                My.Forms.ModeChoiceForm.Show(My.Forms.AppHost)
+                My.Forms.LaunchChooserForm.Show(My.Forms.AppHost)
             ElseIf firstExists Then
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
                 OpenDocument(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty))
@@ -195,8 +195,8 @@ Public NotInheritable Class ProcessingState
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144011247)), path), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143481793)) Then
-                    My.Forms.AppHost.AddOwnedForm(My.Forms.SetupForm)
-                    My.Forms.SetupForm.Show()
+                    My.Forms.AppHost.AddOwnedForm(My.Forms.SettingsForm)
+                    My.Forms.SettingsForm.Show()
                 End If
             End If
         Catch ex As Exception

@@ -14,7 +14,7 @@ Public NotInheritable Class ServiceRegistry
     ''' collected, until its slot is overwritten or set to Nothing.
     ''' </summary>
     Private Shared _dataGridForm17 As DataGridForm17
-    Private Shared _aboutForm As AboutForm2
+    Private Shared _aboutForm As AboutForm
     Private Shared _infoDialog As InfoDialog
     Private Shared _entryEditorForm2 As EntryEditorForm2
     Private Shared _dataEntryForm2 As DataEntryForm2
@@ -152,10 +152,10 @@ Public NotInheritable Class ServiceRegistry
     End Sub
 
 
-    Public Shared Function GetSlot02() As AboutForm2
+    Public Shared Function GetSlot02() As AboutForm
         Return ServiceRegistry._aboutForm
     End Function
-    Public Shared Sub SetSlot02(ByVal value As AboutForm2)
+    Public Shared Sub SetSlot02(ByVal value As AboutForm)
         ServiceRegistry._aboutForm = value
     End Sub
 

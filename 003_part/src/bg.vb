@@ -943,7 +943,7 @@ Public NotInheritable Class bg
             ' An unreachable source connection opens the connection form instead of continuing.
             If DataAccess.TestConnectionString(koneksiSumber, False) = False Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Tersimpan"), 10000)
-                My.Forms.FormKoneksiDatabase.Show(Me)
+                My.Forms.ConnectionSettingsForm.Show(Me)
                 Exit Sub
             End If
 
@@ -1008,7 +1008,7 @@ Public NotInheritable Class bg
 
             If DataAccess.TestConnectionString(koneksiSumber, False) = False Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Tersimpan"), 10000)
-                My.Forms.FormKoneksiDatabase.Show(Me)
+                My.Forms.ConnectionSettingsForm.Show(Me)
                 Exit Sub
             End If
 
@@ -1048,7 +1048,7 @@ Public NotInheritable Class bg
 
             If DataAccess.TestConnectionString(koneksiSumber, False) = False Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Tersimpan"), 10000)
-                My.Forms.FormKoneksiDatabase.Show(Me)
+                My.Forms.ConnectionSettingsForm.Show(Me)
                 Exit Sub
             End If
 
@@ -1087,7 +1087,7 @@ Public NotInheritable Class bg
 
             If DataAccess.TestConnectionString(koneksiSumber, False) = False Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Koneksi sumber tidak valid"), 10000)
-                My.Forms.FormKoneksiDatabase.Show(Me)
+                My.Forms.ConnectionSettingsForm.Show(Me)
                 Exit Sub
             End If
 
@@ -1165,7 +1165,7 @@ Public NotInheritable Class bg
 
             If DataAccess.TestConnectionString(koneksiSumber, False) = False Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Koneksi sumber tidak valid"), 10000)
-                My.Forms.FormKoneksiDatabase.Show(Me)
+                My.Forms.ConnectionSettingsForm.Show(Me)
                 Exit Sub
             End If
 
@@ -1225,7 +1225,7 @@ Public NotInheritable Class bg
 
             If DataAccess.TestConnectionString(koneksiSumber, False) = False Then
                 GridHelper.ShowTimedAlert("Koneksi database tidak tersedia", 10000)
-                My.Forms.FormKoneksiDatabase.Show(Me)
+                My.Forms.ConnectionSettingsForm.Show(Me)
                 Exit Sub
             End If
 
