@@ -32,7 +32,8 @@ namespace DevExpress.XtraEditors
 
         void FitSize()
         {
-            if (autoSizeMode == LabelAutoSizeMode.None || Dock == DockStyle.Fill) return;
+            // Default keeps the size the designer saved (it was measured there); Horizontal and Vertical fit the text.
+            if (autoSizeMode == LabelAutoSizeMode.None || autoSizeMode == LabelAutoSizeMode.Default || Dock == DockStyle.Fill) return;
             var flags = TextFormatFlags.NoPadding | (UseMnemonic ? 0 : TextFormatFlags.NoPrefix);
             if (autoSizeMode == LabelAutoSizeMode.Vertical)
             {

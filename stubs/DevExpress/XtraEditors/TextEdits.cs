@@ -47,7 +47,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemPopupBase : RepositoryItemButtonEdit
     {
-        public RepositoryItemPopupBase() { Buttons.Add(new EditorButton(ButtonPredefines.Combo)); }
         public bool PopupSizeable { get; set; }
         public bool ShowPopupCloseButton { get; set; }
         public bool AllowDropDownWhenReadOnly { get; set; }
@@ -81,7 +80,7 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemSpinEdit : RepositoryItemButtonEdit
     {
-        public RepositoryItemSpinEdit() { Mask.MaskType = MaskType.Numeric; Mask.EditMask = "N00"; Buttons.Clear(); }
+        public RepositoryItemSpinEdit() { Mask.MaskType = MaskType.Numeric; Mask.EditMask = "N00"; }
         public decimal MinValue { get; set; }
         public decimal MaxValue { get; set; }
         public decimal Increment { get; set; } = 1m;
@@ -136,7 +135,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemHyperLinkEdit : RepositoryItemButtonEdit
     {
-        public RepositoryItemHyperLinkEdit() { Buttons.Clear(); }
         public string Caption { get; set; }
         public bool SingleClick { get; set; }
         public Color LinkColor { get; set; } = Color.Blue;
@@ -226,7 +224,7 @@ namespace DevExpress.XtraEditors
         protected void SetBoxText(string text)
         {
             updatingBox = true;
-            try { Box.Text = text ?? ""; }
+            try { Box.Text = text ?? ""; if (!Box.Focused && Box.IsHandleCreated) { Box.Select(0, 0); Box.ScrollToCaret(); } }
             finally { updatingBox = false; }
         }
 
@@ -334,42 +332,53 @@ namespace DevExpress.XtraEditors
         {
             switch (b.Kind)
             {
-                case ButtonPredefines.Combo: case ButtonPredefines.DropDown: case ButtonPredefines.Down: return "\u25BE";
-                case ButtonPredefines.Up: return "\u25B4";
                 case ButtonPredefines.Clear: case ButtonPredefines.Delete: case ButtonPredefines.Close: return "\u00D7";
-                case ButtonPredefines.Plus: case ButtonPredefines.SpinUp: return "+";
-                case ButtonPredefines.Minus: case ButtonPredefines.SpinDown: return "\u2212";
+                case ButtonPredefines.Plus: return "+";
+                case ButtonPredefines.Minus: return "\u2212";
                 case ButtonPredefines.Glyph: return b.Caption;
                 case ButtonPredefines.OK: return "OK";
                 default: return "\u2026";
             }
         }
 
+        // The buttons shown: the editor's own, or its kind's default when it has none.
+        protected virtual System.Collections.Generic.IList<EditorButton> ShownButtons { get { return Properties.Buttons.Count > 0 ? Properties.Buttons : (System.Collections.Generic.IList<EditorButton>)new[] { new EditorButton(DefaultButtonKind) }; } }
+        protected virtual ButtonPredefines DefaultButtonKind { get { return ButtonPredefines.Ellipsis; } }
+        // Spin editors put their two buttons one above the other.
+        protected virtual bool StackButtons { get { return false; } }
+
         int builtFor = -1;
         void BuildButtons()
         {
             if (buttonPanel == null || !(base.Properties is RepositoryItemButtonEdit p)) return;
-            int key = p.Buttons.Count * 31 + (p.ReadOnly ? 1 : 0);
-            foreach (var b in p.Buttons) key = key * 17 + (b.Visible ? (int)b.Kind + 2 : 1);
+            var buttons = ShownButtons;
+            int key = buttons.Count * 31 + (p.ReadOnly ? 1 : 0);
+            foreach (var b in buttons) key = key * 17 + (b.Visible ? (int)b.Kind + 2 : 1);
             if (key == builtFor) return;
             builtFor = key;
             buttonPanel.Controls.Clear();
-            foreach (var eb in p.Buttons)
+            buttonPanel.FlowDirection = StackButtons ? FlowDirection.TopDown : FlowDirection.LeftToRight;
+            foreach (var eb in buttons)
             {
                 if (!eb.Visible) continue;
-                var btn = new Button { Text = ButtonText(eb), Image = eb.Image, Width = eb.Width > 0 ? eb.Width : 18, Dock = DockStyle.None, Margin = Padding.Empty, TabStop = false, Enabled = eb.Enabled, FlatStyle = FlatStyle.Flat, Padding = Padding.Empty };
-                btn.FlatAppearance.BorderSize = 1;
-                btn.Height = Math.Max(Height, 18);
+                var btn = new EditButtonControl { Kind = eb.Kind, Text = ButtonText(eb), Image = eb.Image, Width = eb.Width > 0 ? eb.Width : StackButtons ? 16 : 18, Margin = Padding.Empty, Enabled = eb.Enabled };
                 var captured = eb;
                 btn.Click += (s, e) => PerformClick(captured);
                 buttonPanel.Controls.Add(btn);
             }
+            SizeButtons();
+        }
+
+        void SizeButtons()
+        {
+            int n = buttonPanel.Controls.Count;
+            foreach (Control c in buttonPanel.Controls) c.Height = StackButtons && n > 0 ? Math.Max(Height / n, 6) : Math.Max(Height, 18);
         }
 
         protected override void OnSizeChanged(EventArgs e)
         {
             base.OnSizeChanged(e);
-            if (buttonPanel != null) foreach (Control c in buttonPanel.Controls) c.Height = Height;
+            if (buttonPanel != null) SizeButtons();
         }
 
         // Raises ButtonClick and does what the button's kind asks.
@@ -388,6 +397,32 @@ namespace DevExpress.XtraEditors
         }
     }
 
+    // A painted editor button: arrows for drop-down and spin kinds, its text otherwise.
+    internal class EditButtonControl : Control
+    {
+        bool pressed;
+        public EditButtonControl() { SetStyle(ControlStyles.Selectable, false); SetStyle(ControlStyles.OptimizedDoubleBuffer | ControlStyles.AllPaintingInWmPaint | ControlStyles.ResizeRedraw, true); }
+        public ButtonPredefines Kind { get; set; }
+        public Image Image { get; set; }
+        protected override void OnMouseDown(MouseEventArgs e) { pressed = true; Invalidate(); base.OnMouseDown(e); }
+        protected override void OnMouseUp(MouseEventArgs e) { pressed = false; Invalidate(); base.OnMouseUp(e); }
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            var r = ClientRectangle;
+            if (r.Width <= 0 || r.Height <= 0) return;
+            var state = !Enabled ? ButtonState.Inactive : pressed ? ButtonState.Pushed : ButtonState.Normal;
+            switch (Kind)
+            {
+                case ButtonPredefines.Combo: case ButtonPredefines.DropDown: case ButtonPredefines.Down: ControlPaint.DrawComboButton(e.Graphics, r, state); return;
+                case ButtonPredefines.SpinUp: case ButtonPredefines.Up: ControlPaint.DrawScrollButton(e.Graphics, r, ScrollButton.Up, state); return;
+                case ButtonPredefines.SpinDown: ControlPaint.DrawScrollButton(e.Graphics, r, ScrollButton.Down, state); return;
+            }
+            ControlPaint.DrawButton(e.Graphics, r, state);
+            if (Image != null) e.Graphics.DrawImage(Image, r.Left + (r.Width - Image.Width) / 2, r.Top + (r.Height - Image.Height) / 2, Image.Width, Image.Height);
+            else TextRenderer.DrawText(e.Graphics, Text, Font, r, Enabled ? ForeColor : SystemColors.GrayText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+        }
+    }
+
     // A button edit with a drop-down; the editors below say what the drop-down holds.
     public class PopupBaseEdit : ButtonEdit
     {
@@ -403,6 +438,7 @@ namespace DevExpress.XtraEditors
         public new RepositoryItemPopupBase Properties { get { return (RepositoryItemPopupBase)base.Properties; } }
         public bool IsPopupOpen { get { return dropDown != null && dropDown.Visible; } }
         protected override bool ShowsNullText { get { return true; } }
+        protected override ButtonPredefines DefaultButtonKind { get { return ButtonPredefines.Combo; } }
 
         // The control shown in the drop-down, or null when there is none.
         protected virtual Control CreatePopupControl() { return null; }
@@ -525,13 +561,20 @@ namespace DevExpress.XtraEditors
         protected override object ConvertEditValue(object value)
         {
             if (IsNull(value)) return Properties.AllowNullInput == DefaultBoolean.True ? value : (object)Properties.Clamp(0m);
-            if (value is string s) { value = base.ConvertEditValue(s); if (value is string) return EditValue; }
+            if (value is string s)
+            {
+                value = base.ConvertEditValue(s);
+                if (value is string)
+                {
+                    if (!decimal.TryParse(s, NumberStyles.Number, CultureInfo.CurrentCulture, out decimal d) && !decimal.TryParse(s, NumberStyles.Number, CultureInfo.InvariantCulture, out d)) return EditValue;
+                    value = d;
+                }
+            }
             try { return Properties.Clamp(Convert.ToDecimal(value, CultureInfo.CurrentCulture)); }
             catch (FormatException) { return EditValue; }
             catch (InvalidCastException) { return EditValue; }
         }
 
-        protected override string ButtonText(EditorButton b) { return b.Kind == ButtonPredefines.SpinDown ? "\u25BE" : "\u25B4"; }
 
         protected override void OnButtonPressed(EditorButton button)
         {
@@ -553,17 +596,8 @@ namespace DevExpress.XtraEditors
         }
 
         // A spin edit shows an up and a down button, whatever button the designer gave it.
-        bool fixingButtons;
-        protected override void OnPropertiesChanged(object sender, EventArgs e)
-        {
-            if (!fixingButtons && base.Properties is RepositoryItemSpinEdit p && (p.Buttons.Count != 2 || p.Buttons[0].Kind != ButtonPredefines.SpinUp))
-            {
-                fixingButtons = true;
-                try { p.Buttons.Clear(); p.Buttons.AddRange(new[] { new EditorButton(ButtonPredefines.SpinUp), new EditorButton(ButtonPredefines.SpinDown) }); }
-                finally { fixingButtons = false; }
-            }
-            base.OnPropertiesChanged(sender, e);
-        }
+        protected override System.Collections.Generic.IList<EditorButton> ShownButtons { get { return new[] { new EditorButton(ButtonPredefines.SpinUp), new EditorButton(ButtonPredefines.SpinDown) }; } }
+        protected override bool StackButtons { get { return true; } }
     }
 
     public class CalcEdit : PopupBaseEdit
@@ -616,7 +650,6 @@ namespace DevExpress.XtraEditors
 
     public class TimeEdit : ButtonEdit
     {
-        public TimeEdit() { Properties.Buttons.Clear(); }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemTimeEdit(); }
         public new RepositoryItemTimeEdit Properties { get { return (RepositoryItemTimeEdit)base.Properties; } }
         public DateTime Time { get { return EditValue is DateTime d ? d : EditValue is TimeSpan t ? DateTime.Today + t : DateTime.MinValue; } set { EditValue = value; } }
@@ -625,6 +658,16 @@ namespace DevExpress.XtraEditors
             if (value is TimeSpan t) return DateTime.Today + t;
             if (value is string s) { value = base.ConvertEditValue(s); return value is string ? EditValue : value; }
             return value;
+        }
+
+        // Up and down change the time by a minute.
+        protected override System.Collections.Generic.IList<EditorButton> ShownButtons { get { return new[] { new EditorButton(ButtonPredefines.SpinUp), new EditorButton(ButtonPredefines.SpinDown) }; } }
+        protected override bool StackButtons { get { return true; } }
+        protected override void OnButtonPressed(EditorButton button)
+        {
+            if (ReadOnly) return;
+            var t = EditValue is DateTime d ? d : DateTime.Today;
+            Time = t.AddMinutes(button.Kind == ButtonPredefines.SpinDown ? -1 : 1);
         }
     }
 
