@@ -9,6 +9,7 @@ using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using DevExpress.XtraEditors;
 using DevExpress.XtraEditors.Repository;
 
 namespace DevExpress.XtraBars
@@ -393,10 +394,11 @@ namespace DevExpress.XtraBars
         }
     }
 
-    // An editor in a bar: the caption, then a text box bound to EditValue.
+    // An editor in a bar: the caption, then the editor that Edit makes, bound to EditValue.
     public partial class BarEditItem : BarItem
     {
         object editValue;
+        bool fromEditor;
         public BarEditItem() { }
         public BarEditItem(BarManager manager, RepositoryItem edit) { Edit = edit; manager?.Items.Add(this); }
         public event EventHandler EditValueChanged;
@@ -417,12 +419,17 @@ namespace DevExpress.XtraBars
 
         internal override ToolStripItem NewView(ViewPlace place)
         {
-            var panel = new FlowLayoutPanel { AutoSize = true, WrapContents = false, BackColor = Color.Transparent, Margin = Padding.Empty };
-            var label = new Label { AutoSize = true, Anchor = AnchorStyles.Left };
-            var box = new TextBox { Width = EditWidth };
-            box.TextChanged += (s, e) => { if (box.Focused) EditValue = box.Text; };
+            var panel = new FlowLayoutPanel { AutoSize = true, WrapContents = false, Margin = Padding.Empty };
+            var label = new Label { AutoSize = true, Margin = new Padding(3, 6, 3, 0) };
+            BaseEdit editor = Edit?.CreateEditor() ?? new TextEdit();
+            editor.EditValue = editValue;
+            editor.EditValueChanged += (s, e) =>
+            {
+                fromEditor = true;
+                try { EditValue = editor.EditValue; } finally { fromEditor = false; }
+            };
             panel.Controls.Add(label);
-            panel.Controls.Add(box);
+            panel.Controls.Add(editor);
             return new ToolStripControlHost(panel);
         }
 
@@ -433,10 +440,10 @@ namespace DevExpress.XtraBars
             var panel = (Control)((ToolStripControlHost)view).Control;
             panel.Controls[0].Text = Caption;
             panel.Controls[0].Visible = Caption.Length > 0 && PaintStyle != BarItemPaintStyle.Standard;
-            var box = panel.Controls[1];
-            box.Width = Width > 0 ? Width : EditWidth;
-            var text = Convert.ToString(editValue);
-            if (box.Text != text) box.Text = text;
+            var editor = (BaseEdit)panel.Controls[1];
+            editor.Width = Width > 0 ? Width : EditWidth;
+            if (EditHeight > 0) editor.Height = EditHeight;
+            if (!fromEditor) editor.EditValue = editValue;
         }
     }
 
