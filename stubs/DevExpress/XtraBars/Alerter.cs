@@ -41,7 +41,6 @@ namespace DevExpress.XtraBars.Alerter
         public AlertFormDisplaySpeed FormDisplaySpeed { get; set; }
         public int AutoFormDelay { get; set; } = 7000;
         public bool AutoHeight { get; set; }
-        public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
         public AppearanceObject AppearanceText { get; } = new AppearanceObject();
 
         public void Show(Form owner, string caption, string text) { Show(owner, new AlertInfo(caption, text)); }
@@ -57,6 +56,7 @@ namespace DevExpress.XtraBars.Alerter
             };
             var picture = new PictureBox { Image = info.Image, Dock = DockStyle.Left, Width = info.Image == null ? 0 : 56, SizeMode = PictureBoxSizeMode.CenterImage };
             var label = new Label { Text = info.Text ?? "", Dock = DockStyle.Fill, Padding = new Padding(6) };
+            if (AppearanceText.Options.UseFont) label.Font = AppearanceText.Font;
             form.Controls.Add(label);
             form.Controls.Add(picture);
             if (AutoHeight)

@@ -139,7 +139,11 @@ namespace DevExpress.XtraBars
         BarItemLinkAlignment alignment;
         BarShortcut shortcut;
 
-        public BarItem() { ImageOptions = new BarItemImageOptions(this); }
+        public BarItem()
+        {
+            ImageOptions = new BarItemImageOptions(this);
+            ItemAppearance.Normal.Changed += (s, e) => UpdateViews();
+        }
         public BarItem(BarManager manager, string caption) : this()
         {
             this.caption = caption ?? "";
@@ -229,6 +233,9 @@ namespace DevExpress.XtraBars
             view.Available = (visibility == BarItemVisibility.Always || visibility == BarItemVisibility.OnlyInRuntime) && (link == null || link.Visible);
             view.Alignment = alignment == BarItemLinkAlignment.Right || alignment == BarItemLinkAlignment.Far ? ToolStripItemAlignment.Right : ToolStripItemAlignment.Left;
             view.ToolTipText = string.IsNullOrEmpty(hint) ? null : hint;
+            var look = ItemAppearance.Normal;
+            if (look.Options.UseFont) view.Font = look.Font;
+            if (look.Options.UseForeColor) view.ForeColor = look.ForeColor;
             // Menus show glyph and caption; bars show the caption only for Caption and CaptionGlyph.
             if (Glyph == null || paintStyle == BarItemPaintStyle.Caption) view.DisplayStyle = ToolStripItemDisplayStyle.Text;
             else if (paintStyle == BarItemPaintStyle.CaptionGlyph || place <= ViewPlace.MainMenu) view.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText;
