@@ -9,6 +9,7 @@ using System.Globalization;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Data.Filtering;
+using DevExpress.Utils;
 using DevExpress.XtraGrid.Columns;
 
 namespace DevExpress.XtraGrid.Views.Base
@@ -22,6 +23,7 @@ namespace DevExpress.XtraGrid.Views.Base
         int focused = GridControl.InvalidRowHandle;
         DataGridView attached;
         bool syncing;
+        object touchedNew;
         readonly Dictionary<Tuple<object, GridColumn>, object> unboundValues = new Dictionary<Tuple<object, GridColumn>, object>();
 
         public ColumnView()
@@ -33,6 +35,8 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         public GridColumnCollection Columns { get; private set; }
+        public GridColumn[] VisibleColumns { get { return ShownColumns().ToArray(); } }
+        public DevExpress.XtraGrid.Views.Grid.GridColumnSortInfoCollection SortInfo { get; } = new DevExpress.XtraGrid.Views.Grid.GridColumnSortInfoCollection();
         public ColumnViewOptionsBehavior OptionsBehavior { get { return BehaviorOptions; } }
         public ColumnViewOptionsSelection OptionsSelection { get { return SelectionOptions; } }
         public ColumnViewOptionsView OptionsView { get { return ViewOptions; } }
@@ -98,6 +102,7 @@ namespace DevExpress.XtraGrid.Views.Base
             {
                 if (focused >= DataRowCount) focused = DataRowCount > 0 ? DataRowCount - 1 : GridControl.InvalidRowHandle;
             }
+
         }
 
         public void PopulateColumns()
@@ -138,8 +143,8 @@ namespace DevExpress.XtraGrid.Views.Base
             table.CellBeginEdit += OnTableCellBeginEdit;
             table.EditingControlShowing += (s, e) => { if (ShownEditor != null) ShownEditor(this, EventArgs.Empty); };
             table.CellEndEdit += OnTableCellEndEdit;
+            table.CellValidating += OnTableCellValidating;
             table.RowValidating += OnTableRowValidating;
-            table.UserAddedRow += (s, e) => { focused = GridControl.NewItemRowHandle; RaiseInitNewRow(GridControl.NewItemRowHandle); };
             table.UserDeletingRow += OnTableUserDeletingRow;
             table.DataError += (s, e) => { e.ThrowException = false; };
             table.SelectionChanged += (s, e) => { if (SelectionChanged != null) SelectionChanged(this, EventArgs.Empty); };
@@ -345,11 +350,11 @@ namespace DevExpress.XtraGrid.Views.Base
         internal string DisplayText(int rowHandle, GridColumn column, object value)
         {
             string text = null;
-            FormatCell(column, value, ref text);
-            if (text == null) text = value == null || value == DBNull.Value ? string.Empty : Convert.ToString(value, CultureInfo.CurrentCulture);
+            LookupText(column, value, ref text);
+            if (text == null) text = CellText.Of(column.DisplayFormat, value);
             return text;
         }
-        partial void FormatCell(GridColumn column, object value, ref string text);
+        partial void LookupText(GridColumn column, object value, ref string text);
 
         // ---- focus and selection ----
 
@@ -481,16 +486,29 @@ namespace DevExpress.XtraGrid.Views.Base
         public virtual void AddNewRow()
         {
             if (!UpdateCurrentRow() || boundList == null || !boundList.AllowNew) return;
-            var cm = attached != null && attached.DataSource != null && attached.BindingContext != null
-                ? attached.BindingContext[attached.DataSource, attached.DataMember] as CurrencyManager : null;
-            if (cm != null && cm.List == list) { syncing = true; try { cm.AddNew(); } finally { syncing = false; } }
-            else boundList.AddNew();
+            if (GetRow(GridControl.NewItemRowHandle) == null)
+            {
+                var cm = attached != null && attached.DataSource != null && attached.BindingContext != null
+                    ? attached.BindingContext[attached.DataSource, attached.DataMember] as CurrencyManager : null;
+                syncing = true;
+                try { if (cm != null && cm.List == list) cm.AddNew(); else boundList.AddNew(); }
+                finally { syncing = false; }
+            }
             pendingNew = list[list.Count - 1];
             SetFocused(GridControl.NewItemRowHandle);
             ShowFocus();
-            RaiseInitNewRow(GridControl.NewItemRowHandle);
+            StartNewRow();
         }
         internal virtual void RaiseInitNewRow(int rowHandle) { }
+
+        // The new item row's first edit: InitNewRow fills its defaults.
+        void StartNewRow()
+        {
+            var row = GetRow(GridControl.NewItemRowHandle);
+            if (row == null || row == touchedNew) return;
+            touchedNew = row;
+            RaiseInitNewRow(GridControl.NewItemRowHandle);
+        }
 
         // Ends the focused row's edit after ValidateRow passes; False keeps the row in edit.
         public virtual bool UpdateCurrentRow()
@@ -501,7 +519,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (row == null) return true;
             var drv = row as DataRowView;
             bool editing = drv != null ? drv.IsEdit || drv.IsNew : IsPendingNew(row);
-            if (!editing) return true;
+            if (!editing || IsPendingNew(row) && row != touchedNew) return true;
             if (!RowIsValid(handle, row)) return false;
             var cm = attached != null && attached.BindingContext != null && attached.DataSource != null
                 ? attached.BindingContext[attached.DataSource, attached.DataMember] as CurrencyManager : null;
@@ -517,6 +535,8 @@ namespace DevExpress.XtraGrid.Views.Base
             finally { syncing = false; }
             if (row == pendingNew) pendingNew = null;
             if (handle == GridControl.NewItemRowHandle) SetFocused(list.IndexOf(row));
+            // Mono's DataGridView shows a committed new row twice; a reset lays its rows anew.
+            if (cm != null && attached.Rows.Count != list.Count) { syncing = true; try { cm.Refresh(); } finally { syncing = false; } ShowFocus(); }
             return true;
         }
         public void CancelUpdateCurrentRow()
@@ -544,7 +564,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (syncing || e.RowIndex < 0 || e.RowIndex >= attached.Rows.Count || attached.Rows[e.RowIndex].IsNewRow) return;
             var row = e.RowIndex < list.Count ? list[e.RowIndex] : null;
             var drv = row as DataRowView;
-            if (row == null || !(drv != null ? drv.IsEdit || drv.IsNew : IsPendingNew(row))) return;
+            if (row == null || !(drv != null ? drv.IsEdit || drv.IsNew : IsPendingNew(row)) || IsPendingNew(row) && row != touchedNew) return;
             int handle = IsPendingNew(row) ? GridControl.NewItemRowHandle : e.RowIndex;
             if (!RowIsValid(handle, row)) e.Cancel = true;
             else if (row == pendingNew) pendingNew = null;
@@ -554,6 +574,7 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             var column = attached.Columns[e.ColumnIndex].Tag as GridColumn;
             if (column != null && column.ReadOnly) { e.Cancel = true; return; }
+            if (attached.Rows[e.RowIndex].IsNewRow || e.RowIndex >= DataRowCount) { SetFocused(GridControl.NewItemRowHandle); StartNewRow(); }
             if (ShowingEditor == null) return;
             var args = new CancelEventArgs();
             ShowingEditor(this, args);
@@ -572,6 +593,21 @@ namespace DevExpress.XtraGrid.Views.Base
                 RaiseCellValueChanged(e.RowIndex, column, value);
             }
         }
+
+        // ValidatingEditor runs before a cell's edited value is taken; an invalid value keeps the editor open.
+        void OnTableCellValidating(object sender, DataGridViewCellValidatingEventArgs e)
+        {
+            if (syncing || !attached.IsCurrentCellInEditMode) return;
+            var column = attached.Columns[e.ColumnIndex].Tag as GridColumn;
+            object value = e.FormattedValue;
+            bool valid = true;
+            string errorText = null;
+            ValidateEditor(column, ref value, ref valid, ref errorText);
+            attached.Rows[e.RowIndex].Cells[e.ColumnIndex].ErrorText = valid ? string.Empty : errorText ?? "Invalid value";
+            if (!valid) e.Cancel = true;
+            else if (!object.Equals(value, e.FormattedValue) && attached.EditingControl != null) attached.EditingControl.Text = Convert.ToString(value);
+        }
+        partial void ValidateEditor(GridColumn column, ref object value, ref bool valid, ref string errorText);
 
         void OnTableDirty(object sender, EventArgs e)
         {
@@ -665,6 +701,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (GridControl != null && GridControl.Find.FindEdit.Text != findText) GridControl.Find.FindEdit.Text = findText;
             ApplyFilter();
         }
+        public void ShowFilterEditor(GridColumn column) { ShowFindPanel(); }
         public void ShowFindPanel() { if (GridControl != null) GridControl.Find.Visible = true; }
         public void HideFindPanel() { if (GridControl != null) { GridControl.Find.Visible = false; } ApplyFindFilter(string.Empty); }
         public bool IsFindPanelVisible { get { return GridControl != null && GridControl.Find.Visible; } }
@@ -685,6 +722,18 @@ namespace DevExpress.XtraGrid.Views.Base
             try { Rows.RowFilter = string.Join(" AND ", parts); }
             catch (Exception) { Rows.RowFilter = string.Empty; }
         }
+    }
+
+    // The text of a value in a display format (the format's members are the editors' FormatInfo).
+    internal static partial class CellText
+    {
+        internal static string Of(FormatInfo format, object value)
+        {
+            string text = null;
+            if (format != null && value != null && value != DBNull.Value) Format(format, value, ref text);
+            return text ?? (value == null || value == DBNull.Value ? string.Empty : Convert.ToString(value, CultureInfo.CurrentCulture));
+        }
+        static partial void Format(FormatInfo format, object value, ref string text);
     }
 
     // The view's active filter, as the callers read and clear it.

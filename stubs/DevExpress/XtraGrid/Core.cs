@@ -47,7 +47,6 @@ namespace DevExpress.XtraGrid
             Controls.Add(Find);
             Controls.Add(navigator.Strip);
             ViewCollection = new ViewRepositoryCollection();
-            RepositoryItems = new RepositoryItemCollection();
             LevelTree = new GridLevelNode();
             Table.KeyDown += (s, e) => OnKeyDown(e);
             Table.KeyUp += (s, e) => OnKeyUp(e);
@@ -80,8 +79,6 @@ namespace DevExpress.XtraGrid
         public BaseView FocusedView { get { return MainView; } set { } }
         public ViewRepositoryCollection ViewCollection { get; private set; }
         public ViewRepositoryCollection Views { get { return ViewCollection; } }
-        public RepositoryItemCollection RepositoryItems { get; private set; }
-        public RepositoryItemCollection ExternalRepository { get { return RepositoryItems; } set { } }
         public GridLevelNode LevelTree { get; private set; }
         public GridControlNavigator EmbeddedNavigator { get { return navigator; } }
         public bool UseEmbeddedNavigator { get { return navigator.Strip.Visible; } set { navigator.Strip.Visible = value; } }
@@ -149,11 +146,6 @@ namespace DevExpress.XtraGrid
         public void AddRange(BaseView[] views) { foreach (var v in views) if (!Contains(v)) Add(v); }
     }
 
-    public class RepositoryItemCollection : Collection<RepositoryItem>
-    {
-        public void AddRange(RepositoryItem[] items) { foreach (var i in items) Add(i); }
-    }
-
     // Detail levels of a master grid: kept as the designer sets them (the DataGridView shows the master rows).
     public class GridLevelNode
     {
@@ -165,6 +157,12 @@ namespace DevExpress.XtraGrid
     public class GridLevelNodeCollection : Collection<GridLevelNode>
     {
         public void AddRange(GridLevelNode[] nodes) { foreach (var n in nodes) Add(n); }
+        public GridLevelNode Add(string relationName, BaseView levelTemplate)
+        {
+            var node = new GridLevelNode { RelationName = relationName, LevelTemplate = levelTemplate };
+            Add(node);
+            return node;
+        }
     }
 
     // The navigator under the rows: first, previous, next, last, add and delete buttons.

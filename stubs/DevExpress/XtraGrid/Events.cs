@@ -74,11 +74,14 @@ namespace DevExpress.XtraGrid.Views.Base
         public bool Handled { get; set; }
     }
 
-    public class RowObjectCustomDrawEventArgs : CustomDrawEventArgs
+    public partial class RowObjectCustomDrawEventArgs : CustomDrawEventArgs
     {
         public RowObjectCustomDrawEventArgs(Graphics graphics, Rectangle bounds, AppearanceObject appearance, int rowHandle)
             : base(graphics, bounds, appearance) { RowHandle = rowHandle; }
         public int RowHandle { get; private set; }
+        public object Info { get; internal set; }
+        // The grid's own drawing of the part; the DataGridView has already drawn it.
+        public void DefaultDraw() { }
     }
     public delegate void RowObjectCustomDrawEventHandler(object sender, RowObjectCustomDrawEventArgs e);
 }

@@ -68,7 +68,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             base.ApplyOptions();
             var t = Table;
             if (t == null) return;
-            t.AllowUserToAddRows = view.NewItemRowPosition != NewItemRowPosition.None && behavior.AllowAddRows && behavior.Editable && !behavior.ReadOnly;
+            // The new item row is added by the view (AddNewRow), not by the DataGridView, whose own new
+            // row commits an empty row to a bound DataView when the focus leaves it under Mono.
+            t.AllowUserToAddRows = false;
             t.AllowUserToDeleteRows = AllowDelete;
             t.AutoSizeColumnsMode = view.ColumnAutoWidth ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
             t.AutoSizeRowsMode = view.RowAutoHeight ? DataGridViewAutoSizeRowsMode.AllCells : DataGridViewAutoSizeRowsMode.None;
@@ -85,9 +87,17 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         bool focusCellOnly { get { return behavior.Editable && !behavior.ReadOnly && !selection.MultiSelect; } }
 
+        bool AllowNewItemRow { get { return view.NewItemRowPosition != NewItemRowPosition.None && behavior.AllowAddRows && behavior.Editable && !behavior.ReadOnly; } }
+
         internal override void AttachView(DataGridView table)
         {
             table.RowPostPaint += OnRowPostPaint;
+            // Down on the last row starts the new item row.
+            table.KeyDown += (s, e) =>
+            {
+                if (e.KeyCode == Keys.Down && !e.Handled && AllowNewItemRow && FocusedRowHandle == DataRowCount - 1 && UpdateCurrentRow())
+                { AddNewRow(); e.Handled = true; }
+            };
         }
 
         // The row indicator shows the text that CustomDrawRowIndicator puts in e.Info.DisplayText.
@@ -167,11 +177,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         public void ColumnsCustomization() { ShowCustomization(); }
         public void HideCustomization() { if (customization != null) customization.Close(); }
-        public void ShowFilterEditor(GridColumn column) { ShowFindPanel(); }
+        public void ClearGrouping() { foreach (var c in Columns) c.GroupIndex = -1; }
+        // The auto filter row is not shown, so there are no values to fill in.
+        public void GuessAutoFilterRowValuesFromFilter() { }
 
         public GridFormatRuleCollection FormatRules { get; } = new GridFormatRuleCollection();
         public GridFormatConditionCollection FormatConditions { get; } = new GridFormatConditionCollection();
-        public GridColumnSortInfoCollection SortInfo { get; } = new GridColumnSortInfoCollection();
     }
 
     public class GridColumnSortInfoCollection : Collection<GridColumnSortInfo>
@@ -247,6 +258,7 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
     public class GridGroupRowInfo
     {
         public string GroupText { get; set; }
+        public string GroupValueText { get; set; }
         public int RowHandle { get; set; }
         public object EditValue { get; set; }
         public GridColumn Column { get; set; }

@@ -33,7 +33,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public bool EnableAppearanceFocusedRow { get; set; } = true;
     }
 
-    public class ColumnViewOptionsFind : ViewOptionsBase
+    public partial class ColumnViewOptionsFind : ViewOptionsBase
     {
         public bool AllowFindPanel { get; set; } = true;
         public bool AlwaysVisible { get; set; }
