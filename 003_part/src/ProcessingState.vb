@@ -156,13 +156,13 @@ Public NotInheritable Class ProcessingState
             ' unless an owned form is already activated.
             If Not firstExists And Not secondExists Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142988018)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If Not FormLauncher.ActivateOwnedForm(My.Forms.MainForm, CallerVerifier.GetString2(-1143481793)) Then
-                    My.Forms.MainForm.AddOwnedForm(My.Forms.SetupForm)
-                    My.Forms.SetupForm.Show()
+                If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143481793)) Then
+                    My.Forms.AppHost.AddOwnedForm(My.Forms.SettingsForm)
+                    My.Forms.SettingsForm.Show()
                 End If
             ElseIf firstExists And secondExists Then
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
-                My.Forms.ModeChoiceForm.Show(My.Forms.MainForm)
+                My.Forms.LaunchChooserForm.Show(My.Forms.AppHost)
             ElseIf firstExists Then
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
                 OpenDocument(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty))
@@ -185,18 +185,18 @@ Public NotInheritable Class ProcessingState
             If System.IO.File.Exists(path) Then
                 ' A new MainForm2 is created only when ActivateOwnedForm finds no owned form to
                 ' bring forward.
-                If Not FormLauncher.ActivateOwnedForm(My.Forms.MainForm, CallerVerifier.GetString2(-1143061635)) Then
+                If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143061635)) Then
 
                     Dim frm As New MainForm2(path)
-                    My.Forms.MainForm.AddOwnedForm(frm)
+                    My.Forms.AppHost.AddOwnedForm(frm)
                     frm.Show()
 
                 End If
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144011247)), path), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If Not FormLauncher.ActivateOwnedForm(My.Forms.MainForm, CallerVerifier.GetString2(-1143481793)) Then
-                    My.Forms.MainForm.AddOwnedForm(My.Forms.SetupForm)
-                    My.Forms.SetupForm.Show()
+                If Not FormLauncher.ActivateOwnedForm(My.Forms.AppHost, CallerVerifier.GetString2(-1143481793)) Then
+                    My.Forms.AppHost.AddOwnedForm(My.Forms.SettingsForm)
+                    My.Forms.SettingsForm.Show()
                 End If
             End If
         Catch ex As Exception
@@ -1922,7 +1922,7 @@ Public NotInheritable Class ProcessingState
             ' Runs on every exit, including the early refusals, so the caption always shows the
             ' duration of the last attempt in seconds, rounded to three decimals.
             Dim mtk As TimeSpan = Now.Subtract(startTime)
-            My.Forms.MainForm.GetTimingBarItem().Caption = System.Math.Round(mtk.TotalSeconds, 3).ToString()
+            My.Forms.AppHost.GetTimingBarItem().Caption = System.Math.Round(mtk.TotalSeconds, 3).ToString()
 
         End Try
     End Function
@@ -2082,6 +2082,211 @@ Public NotInheritable Class ProcessingState
         Public Rate As Decimal
         Public Limit As Decimal
         Public IsActive As Boolean
+
+
+        ' The fields the rest of the program reads and writes on this record.
+        Public AdditionalAmount As Decimal
+        Public Address As String
+        Public AgentId As Integer
+        Public Amount As Decimal
+        Public Amount2 As Decimal
+        Public Amount3 As Decimal
+        Public Amount4 As Decimal
+        Public AmountDue As Decimal
+        Public ApproverId As Integer
+        Public BalanceAmount As Decimal
+        Public BaseAmount As Decimal
+        Public bjvd As Decimal
+        Public bjve As Decimal
+        Public bjvh As Decimal
+        Public bjvr As Decimal
+        Public bjvs As Decimal
+        Public bjvt As Decimal
+        Public bjvw As Decimal
+        Public BranchDoId As Integer
+        Public ButtonId As Integer
+        Public CampaignId As Integer
+        Public CashBankId As Integer
+        Public CashInType As Integer
+        Public CashOutType As Integer
+        Public CategoryId As Integer
+        Public ChargeAmount As Decimal
+        Public ChargeTypeId As Integer
+        Public CityId As Integer
+        Public CodeA As String
+        Public CodeB As String
+        Public Comment As String
+        Public CompanyId As Integer
+        Public Confirmed As Boolean
+        Public ContactId As Integer
+        Public CostCenterId As Integer
+        Public CurrencyId As Integer
+        Public CurrentRecordId As Integer
+        Public CustomerKey As Integer
+        Public CustomerName As String
+        Public CustomerNumber As Integer
+        Public DateFromText As String
+        Public DateText As String
+        Public DateToText As String
+        Public DefaultDiscount As Decimal
+        Public DefaultEntryId As Integer
+        Public DefaultId As Integer
+        Public DepartmentId As Integer
+        Public Description As String
+        Public DescriptionA As String
+        Public DescriptionB As String
+        Public DestinationStoreId As Integer
+        Public DetailId As Integer
+        Public Discount As Decimal
+        Public DiscountTypeId As Integer
+        Public DisplayMode As Integer
+        Public Divisor As Decimal
+        Public DocumentDate As DateTime
+        Public DocumentId As Integer
+        Public DocumentNumber As Integer
+        Public DocumentType As Integer
+        Public DocumentYear As Integer
+        Public DownloadPictures As Boolean
+        Public DueDate As DateTime
+        Public EntryDate As DateTime
+        Public ExchangeRate As Decimal
+        Public ExtraAmount As Decimal
+        Public ExtraIdA As Integer
+        Public ExtraIdB As Integer
+        Public ExtraText1 As String
+        Public ExtraText2 As String
+        Public FilterId As Integer
+        Public FinalShiftType As Integer
+        Public FirstAccountAmount As Decimal
+        Public FirstAccountId As Integer
+        Public FirstAccountIndex As Integer
+        Public FirstExtraAmount As Decimal
+        Public FirstLayoutId As Integer
+        Public FirstLayoutVersion As Integer
+        Public FirstRate As Decimal
+        Public FirstRateId As Integer
+        Public FormReferenceId As Integer
+        Public GroupCode As String
+        Public GroupId As Integer
+        Public HaAnahtariniAl As String
+        Public HasOpenRecord As Boolean
+        Public HeaderOptionId As Integer
+        Public Id As Integer
+        Public idcClient As Integer
+        Public idcClientContract As Integer
+        Public idcContract As Integer
+        Public idcFirm As Integer
+        Public idcKontakt As Integer
+        Public idcRabota As Integer
+        Public idcRabType As Integer
+        Public idcZp As Integer
+        Public InputDate As DateTime
+        Public InternalComment As String
+        Public IsAccepted As Boolean
+        Public IsChanged As Boolean
+        Public IsConfirmed As Boolean
+        Public IsDelivered As Boolean
+        Public IsDependentCover As Boolean
+        Public IsExisting As Boolean
+        Public IsPosted As Boolean
+        Public IsSaved As Boolean
+        Public IsUrgent As Boolean
+        Public ItemCount As Integer
+        Public LineCount As Integer
+        Public LocationId As Integer
+        Public MainRecordId As Integer
+        Public MainShiftType As Integer
+        Public Mode As Integer
+        Public MovementDate As DateTime
+        Public Note As String
+        Public OfferId As Integer
+        Public OfferText As String
+        Public Option1 As Integer
+        Public Option10 As Integer
+        Public Option11 As Integer
+        Public Option2 As Integer
+        Public Option3 As Integer
+        Public Option4 As Integer
+        Public Option5 As Integer
+        Public Option6 As Integer
+        Public Option7 As Integer
+        Public Option8 As Integer
+        Public Option9 As Integer
+        Public OrderDate As DateTime
+        Public OrderId As Integer
+        Public OrderTime As String
+        Public OurReference As String
+        Public PaidAmount As Decimal
+        Public ParentFilterId As Integer
+        Public ParentId As Integer
+        Public PaymentAmount1 As Decimal
+        Public PaymentAmount2 As Decimal
+        Public PaymentId As Integer
+        Public PaymentMethod1 As Integer
+        Public PaymentMethod2 As Integer
+        Public PaymentType1 As Integer
+        Public PaymentType2 As Integer
+        Public PaymentTypeId As Integer
+        Public PoId As Integer
+        Public PresetAmount As Decimal
+        Public ProjectId As Integer
+        Public ReceiptId As Integer
+        Public ReceiverAddress As String
+        Public ReceiverNationalCode As String
+        Public ReceiverPostalCode As String
+        Public RecordCode As String
+        Public RecordId As Integer
+        Public RecordReportIds As String
+        Public RecordReportNames As String
+        Public RegionId As Integer
+        Public Remark As String
+        Public Remarks As String
+        Public ReportNo As Integer
+        Public SaleDate As DateTime
+        Public SalespersonId As Integer
+        Public SavedId As Integer
+        Public SecondAccountAmount As Decimal
+        Public SecondAccountId As Integer
+        Public SecondAccountIndex As Integer
+        Public SecondaryTableKey As Integer
+        Public SecondExtraAmount As Decimal
+        Public SecondLayoutId As Integer
+        Public SecondLayoutVersion As Integer
+        Public SecondRate As Decimal
+        Public SecondRateId As Integer
+        Public SectionId As Integer
+        Public SelectedItemId As Integer
+        Public SelectedText As String
+        Public Series As String
+        Public SeriesId As Integer
+        Public SeriesNumber As Integer
+        Public ShippingId As Integer
+        Public ShopDescription As String
+        Public ShopId As Integer
+        Public ShortageCount As Integer
+        Public SkipDialog As Boolean
+        Public SourceId As Integer
+        Public SourceNumber As Integer
+        Public StoreId As Integer
+        Public SupplierDocId As Integer
+        Public SupplierId As Integer
+        Public SupplyMethod As String
+        Public SupplyNote As String
+        Public Surcharge As Decimal
+        Public TaxAmount As Decimal
+        Public telerikid As Integer
+        Public TerminalId As Integer
+        Public Terms As String
+        Public TotalAmount As Decimal
+        Public TrackingNumber As Integer
+        Public TransDate As DateTime
+        Public TransTime As String
+        Public UserId As Integer
+        Public UserName As String
+        Public UserType As Integer
+        Public WarehouseId As Integer
+        Public WhereValue5 As Integer
+        Public WhereValue6 As Integer
 
     End Structure
 
