@@ -40,7 +40,6 @@ namespace DevExpress.XtraCharts
     public class Axis { public DefaultBoolean Visibility { get; set; } }
     public class XYDiagram : Diagram
     {
-        public Axis AxisX { get; } = new Axis();
         public Axis AxisY { get; } = new Axis();
     }
     public class XYDiagram3D : Diagram

@@ -31,7 +31,7 @@ namespace DevExpress.XtraPrinting
         public bool WordWrap = true;
         public Image Image;
         public ImageSizeMode Sizing;
-        public bool IsLine, Vertical;
+        public bool IsLine;
         public float LineWidth = 1;
         public DashStyle LineStyle;
         public CheckBoxState? Check;
@@ -121,8 +121,7 @@ namespace DevExpress.XtraPrinting
             var r = b.Rect;
             if (b.IsLine)
             {
-                if (b.Vertical) c.Line(b.ForeColor, b.LineWidth * 0.75f, b.LineStyle, r.X + r.Width / 2, r.Top, r.X + r.Width / 2, r.Bottom);
-                else c.Line(b.ForeColor, b.LineWidth * 0.75f, b.LineStyle, r.Left, r.Y + r.Height / 2, r.Right, r.Y + r.Height / 2);
+                c.Line(b.ForeColor, b.LineWidth * 0.75f, b.LineStyle, r.Left, r.Y + r.Height / 2, r.Right, r.Y + r.Height / 2);
                 return;
             }
             if (b.BackColor.A > 0) c.Fill(b.BackColor, r);

@@ -127,7 +127,7 @@ namespace DevExpress.XtraReports.UI
             }
             else list = Resolve(rb.DataSource ?? dataSource, member);
             var rows = new ArrayList();
-            if (list == null) { rows.Add(null); return rows; }  // no data source: the detail prints once
+            if (list == null) { for (int i = 0; i < rb.ReportPrintOptions.DetailCountOnEmptyDataSource; i++) rows.Add(null); return rows; }  // no data source
             foreach (var r in (IEnumerable)list) rows.Add(r);
             if (!string.IsNullOrEmpty(rb.FilterString))
             {
@@ -207,7 +207,6 @@ namespace DevExpress.XtraReports.UI
                         if (headers[l].RepeatEveryPage) repeatedHeaders.Add((headers[l], hctx));
                     }
                 var dctx = new RowContext { Engine = this, Base = rb, Rows = rows, Parent = parent, Index = i };
-                rb.CurrentContext = dctx;
                 PrintBand(detail, dctx);
                 pageRows.Add(dctx);
                 foreach (var d in detailReports) if (d.Visible) PrintReportBase(d, Rows(d, report.DataSource, dctx), dctx);
@@ -267,7 +266,6 @@ namespace DevExpress.XtraReports.UI
         void PrintBand(Band band, RowContext ctx)
         {
             if (band == null || !band.Visible) return;
-            band.Report.CurrentContext = ctx;
             entries.TryGetValue(band, out int entry); entries[band] = entry + 1;
             bool firstEntry = entry == 0;
             if (breakPending || (pageHasBody && (band.PageBreak == PageBreak.BeforeBand || (band.PageBreak == PageBreak.BeforeBandExceptFirstEntry && !firstEntry))))
@@ -356,7 +354,7 @@ namespace DevExpress.XtraReports.UI
                     return h;
                 }
                 case XRLine line:
-                    bricks.Add(new Brick { Rect = new RectangleF(x, y, w, h), IsLine = true, Vertical = line.LineDirection == LineDirection.Vertical, LineWidth = line.LineWidth, LineStyle = line.LineStyle, ForeColor = line.ForeColor });
+                    bricks.Add(new Brick { Rect = new RectangleF(x, y, w, h), IsLine = true, LineWidth = line.LineWidth, LineStyle = line.LineStyle, ForeColor = line.ForeColor });
                     return h;
                 case XRPictureBox pic:
                 {
@@ -397,14 +395,14 @@ namespace DevExpress.XtraReports.UI
             if (c is XRPageInfo pi)
             {
                 string fmt = pi.TextFormatString;
-                var now = DateTime.Now; string user = Environment.UserName; int start = pi.StartPageNumber;
+                var now = DateTime.Now; string user = Environment.UserName;
                 switch (pi.PageInfo)
                 {
                     case PageInfo.DateTime: b.Text = Format(now, fmt, null); break;
                     case PageInfo.UserName: b.Text = Format(user, fmt, null); break;
                     case PageInfo.None: b.Text = pi.Text; break;
-                    case PageInfo.Number: b.PageText = (n, total) => Format(n + start - 1, fmt, null); break;
-                    default: b.PageText = (n, total) => string.IsNullOrEmpty(fmt) ? (n + start - 1) + " / " + total : SafeFormat(fmt, n + start - 1, total); break;
+                    case PageInfo.Number: b.PageText = (n, total) => Format(n, fmt, null); break;
+                    default: b.PageText = (n, total) => string.IsNullOrEmpty(fmt) ? n + " / " + total : SafeFormat(fmt, n, total); break;
                 }
                 return b;
             }

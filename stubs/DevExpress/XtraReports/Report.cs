@@ -27,7 +27,6 @@ namespace DevExpress.XtraReports.Parameters
         public Type Type { get; set; } = typeof(string);
         public object Value { get; set; }
         public bool Visible { get; set; } = true;
-        public bool MultiValue { get; set; }
         public bool AllowNull { get; set; }
         public string ValueInfo { get => Value == null ? "" : Convert.ToString(Value, System.Globalization.CultureInfo.InvariantCulture); set => Value = ParseValue(value); }
         object ParseValue(string text)
@@ -57,7 +56,6 @@ namespace DevExpress.XtraReports.UI
     public enum GroupUnion { None, WholePage, WithFirstDetail }
     public enum GroupFooterUnion { None, WithLastDetail }
     public enum PrintOnPages { AllPages, NotWithReportHeader, NotWithReportFooter, NotWithReportHeaderAndReportFooter }
-    public enum LineDirection { Horizontal, Vertical, Slant, BackSlant }
 
     public class StylePriority
     {
@@ -72,23 +70,12 @@ namespace DevExpress.XtraReports.UI
         public bool UsePadding { get; set; } = true;
     }
 
-    // Names of script procedures; the stand-in keeps them but runs no scripts.
+    // Names of script procedures, kept as set: the program's reports carry no script source to run them from.
     public class XRControlScripts
     {
         public string OnBeforePrint { get; set; }
-        public string OnAfterPrint { get; set; }
         public string OnPrintOnPage { get; set; }
-        public string OnDraw { get; set; }
-        public string OnEvaluateBinding { get; set; }
-        public string OnSummaryGetResult { get; set; }
-        public string OnSummaryReset { get; set; }
-        public string OnSummaryRowChanged { get; set; }
-        public string OnSummaryCalculated { get; set; }
-        public string OnTextChanged { get; set; }
-        public string OnDataSourceDemanded { get; set; }
-        public string OnParametersRequestBeforeShow { get; set; }
-        public string OnParametersRequestSubmit { get; set; }
-        public string OnFillEmptySpace { get; set; }
+        public string OnPrintProgress { get; set; }
     }
 
     public class XRBinding
@@ -134,27 +121,14 @@ namespace DevExpress.XtraReports.UI
         public SummaryRunning Running { get; set; }
         public string FormatString { get; set; }
         public bool IgnoreNullValues { get; set; }
-        public bool TreatStringsAsNumerics { get; set; } = true;
     }
 
-    public class XRControlStyle : Component
-    {
-        public string Name { get; set; }
-        public Font Font { get; set; }
-        public Color ForeColor { get; set; } = Color.Empty;
-        public Color BackColor { get; set; } = Color.Empty;
-        public Color BorderColor { get; set; } = Color.Empty;
-        public BorderSide? Borders { get; set; }
-        public float? BorderWidth { get; set; }
-        public PaddingInfo? Padding { get; set; }
-        public TextAlignment? TextAlignment { get; set; }
-        public StylePriority StylePriority { get; } = new StylePriority();
-    }
+    // The program's reports name their styles but give no control a style.
+    public class XRControlStyle : Component { public string Name { get; set; } }
 
     public class XRControlStyleSheet : Collection<XRControlStyle>
     {
         public void AddRange(XRControlStyle[] items) { foreach (var s in items) Add(s); }
-        public XRControlStyle this[string name] => this.FirstOrDefault(s => s.Name == name);
     }
 
     public class XRControlCollection : Collection<XRControl>
@@ -196,25 +170,19 @@ namespace DevExpress.XtraReports.UI
         public object Tag { get; set; }
         public string TextFormatString { get; set; }
         public string NullValueText { get; set; }
-        public string StyleName { get; set; }
-        public string EvenStyleName { get; set; }
-        public string OddStyleName { get; set; }
         public VerticalAnchorStyles AnchorVertical { get; set; }
         public BorderDashStyle BorderDashStyle { get; set; }
-        public bool ProcessDuplicatesMode { get; set; }
-        XRControlStyle Style => StyleName == null ? null : RootReport?.StyleSheet[StyleName];
-        public Font Font { get => font ?? Style?.Font ?? Parent?.Font ?? new Font("Times New Roman", 9.75f); set => font = value; }
-        public Color ForeColor { get => foreColor ?? NonEmpty(Style?.ForeColor) ?? Parent?.ForeColor ?? Color.Black; set => foreColor = value; }
-        public Color BackColor { get => backColor ?? NonEmpty(Style?.BackColor) ?? Parent?.BackColor ?? Color.Transparent; set => backColor = value; }
-        public Color BorderColor { get => borderColor ?? NonEmpty(Style?.BorderColor) ?? Parent?.BorderColor ?? Color.Black; set => borderColor = value; }
-        public BorderSide Borders { get => borders ?? Style?.Borders ?? Parent?.Borders ?? BorderSide.None; set => borders = value; }
-        public float BorderWidth { get => borderWidth ?? Style?.BorderWidth ?? Parent?.BorderWidth ?? 1f; set => borderWidth = value; }
-        public PaddingInfo Padding { get => padding ?? Style?.Padding ?? Parent?.Padding ?? new PaddingInfo(0, 0, 0, 0, Dpi); set => padding = value; }
-        public virtual TextAlignment TextAlignment { get => textAlignment ?? Style?.TextAlignment ?? Parent?.TextAlignment ?? TextAlignment.TopLeft; set => textAlignment = value; }
-        static Color? NonEmpty(Color? c) => c.HasValue && !c.Value.IsEmpty ? c : null;
+        // Style values not set on a control come from its container.
+        public Font Font { get => font ?? Parent?.Font ?? new Font("Times New Roman", 9.75f); set => font = value; }
+        public Color ForeColor { get => foreColor ?? Parent?.ForeColor ?? Color.Black; set => foreColor = value; }
+        public Color BackColor { get => backColor ?? Parent?.BackColor ?? Color.Transparent; set => backColor = value; }
+        public Color BorderColor { get => borderColor ?? Parent?.BorderColor ?? Color.Black; set => borderColor = value; }
+        public BorderSide Borders { get => borders ?? Parent?.Borders ?? BorderSide.None; set => borders = value; }
+        public float BorderWidth { get => borderWidth ?? Parent?.BorderWidth ?? 1f; set => borderWidth = value; }
+        public PaddingInfo Padding { get => padding ?? Parent?.Padding ?? new PaddingInfo(0, 0, 0, 0, Dpi); set => padding = value; }
+        public TextAlignment TextAlignment { get => textAlignment ?? Parent?.TextAlignment ?? TextAlignment.TopLeft; set => textAlignment = value; }
         public Band Band { get { for (var c = this; c != null; c = c.Parent) if (c is Band b) return b; return null; } }
         public XtraReportBase Report { get { for (var c = this; c != null; c = c.Parent) if (c is XtraReportBase r) return r; return null; } }
-        public XtraReport RootReport { get { XRControl c = this; while (c.Parent != null) c = c.Parent; return c as XtraReport; } }
         public void SendToBack() { if (Parent != null) { Parent.Controls.Remove(this); Parent.Controls.Insert(0, this); } }
         public void BringToFront() { if (Parent != null) { Parent.Controls.Remove(this); Parent.Controls.Add(this); } }
     }
@@ -230,15 +198,12 @@ namespace DevExpress.XtraReports.UI
     {
         public int LineWidth { get; set; } = 1;
         public System.Drawing.Drawing2D.DashStyle LineStyle { get; set; }
-        public LineDirection LineDirection { get; set; }
     }
 
     public class XRPageInfo : XRLabel
     {
         public PageInfo PageInfo { get; set; } = PageInfo.NumberOfTotal;
         public string Format { get => TextFormatString; set => TextFormatString = value; }
-        public int StartPageNumber { get; set; } = 1;
-        public Band RunningBand { get; set; }
     }
 
     public class XRPictureBox : XRControl
@@ -268,7 +233,6 @@ namespace DevExpress.XtraReports.UI
     {
         public double Weight { get; set; } = 1;
         public XRTableRow Row => Parent as XRTableRow;
-        public int RowSpan { get; set; } = 1;
     }
 
     public class XRTableCellCollection : Collection<XRTableCell>
@@ -294,8 +258,6 @@ namespace DevExpress.XtraReports.UI
         internal XRTableRowCollection(XRTable owner) { this.owner = owner; }
         public void AddRange(XRTableRow[] items) { foreach (var r in items) Add(r); }
         protected override void InsertItem(int index, XRTableRow item) { owner.Controls.Add(item); base.InsertItem(index, item); }
-        public XRTableRow FirstRow => Count > 0 ? this[0] : null;
-        public XRTableRow LastRow => Count > 0 ? this[Count - 1] : null;
     }
 
     public class XRTable : XRControl, ISupportInitialize
@@ -304,7 +266,6 @@ namespace DevExpress.XtraReports.UI
         public XRTableRowCollection Rows { get; }
         public void BeginInit() { }
         public void EndInit() { }
-        public void AdjustSize() { }
         public void BeginUpdate() { }
         public void EndUpdate() { }
     }
@@ -339,15 +300,12 @@ namespace DevExpress.XtraReports.UI
         public CalculatedField this[string name] => this.FirstOrDefault(f => f.Name == name);
     }
 
+    // Set by the designer; the plain layout prints the detail rows in one column.
     public class MultiColumn
     {
         public int ColumnCount { get; set; }
-        public float ColumnWidth { get; set; }
-        public float ColumnSpacing { get; set; }
         public ColumnLayout Layout { get; set; }
-        public MultiColumnMode Mode { get; set; }
     }
-    public enum MultiColumnMode { None, UseColumnCount, UseColumnWidth }
 
     public class Band : XRControl
     {
@@ -363,12 +321,11 @@ namespace DevExpress.XtraReports.UI
     {
         public GroupFieldCollection SortFields { get; } = new GroupFieldCollection();
         public MultiColumn MultiColumn { get; } = new MultiColumn();
-        public bool RepeatCountOnEmptyDataSource { get; set; }
     }
     public class TopMarginBand : Band { public override BandKind BandKind => BandKind.TopMargin; }
     public class BottomMarginBand : Band { public override BandKind BandKind => BandKind.BottomMargin; }
     public class ReportHeaderBand : Band { public override BandKind BandKind => BandKind.ReportHeader; }
-    public class ReportFooterBand : Band { public override BandKind BandKind => BandKind.ReportFooter; public bool PrintAtBottom { get; set; } }
+    public class ReportFooterBand : Band { public override BandKind BandKind => BandKind.ReportFooter; }
     public class PageHeaderBand : Band { public override BandKind BandKind => BandKind.PageHeader; public PrintOnPages PrintOn { get; set; } }
     public class PageFooterBand : Band { public override BandKind BandKind => BandKind.PageFooter; public PrintOnPages PrintOn { get; set; } }
     public class GroupBand : Band
@@ -386,7 +343,6 @@ namespace DevExpress.XtraReports.UI
     {
         public override BandKind BandKind => BandKind.GroupFooter;
         public GroupFooterUnion GroupUnion { get; set; }
-        public bool PrintAtBottom { get; set; }
     }
 
     public class BandCollection : Collection<Band>
@@ -404,8 +360,6 @@ namespace DevExpress.XtraReports.UI
     {
         public bool PrintOnEmptyDataSource { get; set; } = true;
         public int DetailCountOnEmptyDataSource { get; set; } = 1;
-        public int DetailCount { get; set; }
-        public bool BlankDetailsOnEmptyDataSource { get; set; }
     }
 
     // A report or a detail report band: bands printed for each row of its data.
@@ -418,12 +372,6 @@ namespace DevExpress.XtraReports.UI
         public object DataAdapter { get; set; }
         public string FilterString { get; set; }
         public ReportPrintOptions ReportPrintOptions { get; } = new ReportPrintOptions();
-        internal ReportEngine.RowContext CurrentContext;
-        public object GetCurrentColumnValue(string columnName) => CurrentContext == null ? null : CurrentContext.Field(columnName);
-        public T GetCurrentColumnValue<T>(string columnName) { var v = GetCurrentColumnValue(columnName); return v == null || v is DBNull ? default(T) : (T)Convert.ChangeType(v, typeof(T)); }
-        public object GetCurrentRow() => CurrentContext?.Row;
-        public int CurrentRowIndex => CurrentContext?.Index ?? -1;
-        public int RowCount => ReportEngine.Rows(this, DataSource ?? RootReport?.DataSource, null).Count;
     }
 
     public class DetailReportBand : XtraReportBase
@@ -443,14 +391,9 @@ namespace DevExpress.XtraReports.UI
         public PaperKind PaperKind { get => paperKind; set { paperKind = value; if (value != PaperKind.Custom) pageWidth = pageHeight = 0; } }
         public int PageWidth { get => (int)(pageWidth > 0 ? pageWidth : PaperSize().Width); set => pageWidth = value; }
         public int PageHeight { get => (int)(pageHeight > 0 ? pageHeight : PaperSize().Height); set => pageHeight = value; }
-        public float PageWidthF { get => PageWidth; set => pageWidth = value; }
-        public float PageHeightF { get => PageHeight; set => pageHeight = value; }
         public bool Landscape { get => landscape; set => landscape = value; }
-        public string PaperName { get; set; }
         public ReportUnit ReportUnit { get; set; }
         public ScriptLanguage ScriptLanguage { get; set; }
-        public new XRControlScripts Scripts { get; } = new XRControlScripts();
-        public string ScriptsSource { get; set; }
         public float SnapGridSize { get; set; }
         public string Version { get; set; }
         public string DataSourceSchema { get; set; }
@@ -459,7 +402,6 @@ namespace DevExpress.XtraReports.UI
         public bool ShowPrintMarginsWarning { get; set; } = true;
         public bool ShowPrintStatusDialog { get; set; } = true;
         public string PrinterName { get; set; }
-        public string Bookmark { get; set; }
         public Watermark Watermark => PrintingSystem.Watermark;
         public PrintingSystem PrintingSystem { get; } = new PrintingSystem();
         public IList Pages { get { if (PrintingSystem.Document.Pages.Count == 0) CreateDocument(); return PrintingSystem.Document.Pages; } }
@@ -480,19 +422,13 @@ namespace DevExpress.XtraReports.UI
 
         public void ShowPreview() => Doc().ShowPreview(null, false);
         public void ShowPreviewDialog() => Doc().ShowPreview(null, true);
-        public void ShowRibbonPreview() => ShowPreview();
-        public void ShowRibbonPreviewDialog() => ShowPreviewDialog();
         public void Print() => Doc().Print(PrinterName, false);
         public void Print(string printerName) => Doc().Print(string.IsNullOrEmpty(printerName) ? PrinterName : printerName, false);
         public bool? PrintDialog() => Doc().Print(PrinterName, true);
         public void ExportToPdf(string path) => Doc().ExportToPdf(path);
-        public void ExportToPdf(string path, PdfExportOptions options) => ExportToPdf(path);
         public void ExportToPdf(Stream stream) => Doc().ExportToPdf(stream);
-        public void ExportToPdf(Stream stream, PdfExportOptions options) => ExportToPdf(stream);
         public void ExportToXls(string path) => Doc().ExportToSheet(path, false);
-        public void ExportToXls(string path, XlsExportOptions options) => ExportToXls(path);
         public void ExportToXlsx(string path) => Doc().ExportToSheet(path, true);
-        public void ExportToXlsx(string path, XlsxExportOptions options) => ExportToXlsx(path);
         public void ExportToImage(string path) => Doc().ExportToImage(path);
 
         // Layout files are written by the original end-user designer in its own format, which this stand-in does not read.
@@ -511,8 +447,6 @@ namespace DevExpress.XtraReports.UI
         public bool? PrintDialog() => Report.PrintDialog();
         public void ShowPreview() => Report.ShowPreview();
         public void ShowPreviewDialog() => Report.ShowPreviewDialog();
-        public void ShowRibbonPreview() => Report.ShowPreview();
-        public void ShowRibbonPreviewDialog() => Report.ShowPreviewDialog();
         public void Dispose() { }
     }
 
@@ -520,8 +454,6 @@ namespace DevExpress.XtraReports.UI
     {
         public static void ShowPreview(this XtraReport report) => report.ShowPreview();
         public static void ShowPreviewDialog(this XtraReport report) => report.ShowPreviewDialog();
-        public static void ShowRibbonPreview(this XtraReport report) => report.ShowPreview();
-        public static void ShowRibbonPreviewDialog(this XtraReport report) => report.ShowPreviewDialog();
         public static void Print(this XtraReport report) => report.Print();
         public static void Print(this XtraReport report, string printerName) => report.Print(printerName);
         public static bool? PrintDialog(this XtraReport report) => report.PrintDialog();

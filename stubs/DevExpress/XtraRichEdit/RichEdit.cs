@@ -23,7 +23,6 @@ namespace DevExpress.XtraRichEdit
         public RichEditRulerOptions HorizontalRuler { get; } = new RichEditRulerOptions();
         public RichEditRulerOptions VerticalRuler { get; } = new RichEditRulerOptions();
         public RichEditScrollbarOptions HorizontalScrollbar { get; } = new RichEditScrollbarOptions();
-        public RichEditScrollbarOptions VerticalScrollbar { get; } = new RichEditScrollbarOptions();
     }
 
     public class RichEditControl : UserControl
