@@ -32,7 +32,7 @@ namespace DevExpress.Snap.Extensions.UI
     public class MailMergeRibbonPage : RibbonPage { }
     public class MailMergeRibbonPageGroup : RibbonPageGroup { }
     public class PropertiesBarButtonItem : BarButtonItem { }
-    public class RepositoryItemMailMergeCurrentRecordEdit : RepositoryItem { public Control Control { get; set; } }
+    public class RepositoryItemMailMergeCurrentRecordEdit : RepositoryItem { }
     public class SNMergeFieldPropertiesRibbonPageGroup : RibbonPageGroup { }
     public class SNMergeFieldToolsRibbonPage : RibbonPage { }
     public class SnapBarToolbarsListItem : BarLinkContainerItem { }

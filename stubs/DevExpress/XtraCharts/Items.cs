@@ -17,7 +17,7 @@ namespace DevExpress.XtraCharts.UI
     public class ChangeAppearanceGalleryBaseItem : RibbonGalleryBarItem { }
     public class ChangePaletteGalleryBaseItem : BarButtonItem { }
     public class ChangeSeriesViewBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class ChangeSeriesViewRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class ChangeSeriesViewRepositoryItemComboBox : RepositoryItemComboBox { }
     public class ChartAnnotationsRibbonPageGroup : RibbonPageGroup { }
     public class ChartAppearanceRibbonPageGroup : RibbonPageGroup { }
     // Links the command items to the control they act on.
@@ -180,9 +180,9 @@ namespace DevExpress.XtraCharts.UI
     public class RunDesignerChartItem : BarButtonItem { }
     public class SaveAsTemplateChartItem : BarButtonItem { }
     public class SelectAxisMeasureUnitBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class SelectAxisMeasureUnitRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class SelectAxisMeasureUnitRepositoryItemComboBox : RepositoryItemComboBox { }
     public class SelectPeriodBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class SelectPeriodRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class SelectPeriodRepositoryItemComboBox : RepositoryItemComboBox { }
     public class SelectSeriesBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class SelectSeriesRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class SelectSeriesRepositoryItemComboBox : RepositoryItemComboBox { }
 }

@@ -28,8 +28,8 @@ namespace DevExpress.XtraReports.UserDesigner
         public bool ShowDockPanels { get; set; }
         public bool ShowToolbars { get; set; }
     }
-    public class DesignRepositoryItemComboBox : RepositoryItem { }
-    public class RecentlyUsedItemsComboBox : RepositoryItem { }
+    public class DesignRepositoryItemComboBox : RepositoryItemComboBox { }
+    public class RecentlyUsedItemsComboBox : RepositoryItemComboBox { }
     public class DesignBar : Bar { }
     public class BarInfo
     {

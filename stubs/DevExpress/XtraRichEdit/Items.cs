@@ -303,12 +303,12 @@ namespace DevExpress.XtraRichEdit.UI
 
 namespace DevExpress.XtraRichEdit.Forms.Design
 {
-    public class RepositoryItemBorderLineStyle : RepositoryItem { public Control Control { get; set; } }
-    public class RepositoryItemBorderLineWeight : RepositoryItem { public Control Control { get; set; } }
-    public class RepositoryItemFloatingObjectOutlineWeight : RepositoryItem { public Control Control { get; set; } }
+    public class RepositoryItemBorderLineStyle : RepositoryItemComboBox { public Control Control { get; set; } }
+    public class RepositoryItemBorderLineWeight : RepositoryItemComboBox { public Control Control { get; set; } }
+    public class RepositoryItemFloatingObjectOutlineWeight : RepositoryItemComboBox { public Control Control { get; set; } }
 }
 
 namespace DevExpress.XtraRichEdit.Design
 {
-    public class RepositoryItemRichEditFontSizeEdit : RepositoryItem { public Control Control { get; set; } }
+    public class RepositoryItemRichEditFontSizeEdit : RepositoryItemComboBox { public Control Control { get; set; } }
 }

@@ -130,5 +130,5 @@ namespace DevExpress.XtraSpreadsheet.UI
 
 namespace DevExpress.XtraSpreadsheet.Design
 {
-    public class RepositoryItemSpreadsheetFontSizeEdit : RepositoryItem { public Control Control { get; set; } }
+    public class RepositoryItemSpreadsheetFontSizeEdit : RepositoryItemComboBox { public Control Control { get; set; } }
 }
