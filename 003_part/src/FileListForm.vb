@@ -262,4 +262,12 @@ Public Class FileListForm
     Private Sub ViewButton_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ViewButton.ItemClick
         ViewMenuItem_Click(Nothing, Nothing)
     End Sub
+
+    ''' <summary>
+    ''' The texts this form hides are not in the source in readable form; like
+    ''' CallerVerifier.GetString2, each stands for itself and nothing is decoded.
+    ''' </summary>
+    Private Shared Function Base64Decode(ByVal text As String) As String
+        Return text
+    End Function
 End Class
