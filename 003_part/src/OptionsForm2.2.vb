@@ -178,7 +178,7 @@ Partial Public NotInheritable Class OptionsForm2
 
             Dim cestaSUB As String = AppHelper.CombineUrlSegments(UserText.Text, "Hol.txt")
             ' The True argument creates missing remote directories before uploading.
-            ftps.UploadFile(cestaPH, cestaSUB, CType(-1, FluentFTP.FtpExists), True)
+            ftps.UploadFile(cestaPH, cestaSUB, CType(-1, FluentFTP.FtpRemoteExists), True)
             ftps.Disconnect()
             GridHelper.ShowErrorAlert("Copy ok.", 5000)
             Return True

@@ -60,7 +60,7 @@ Partial Public NotInheritable Class PurchaseForm
 
                     ' The True argument lets FluentFTP create missing remote directories.
                     ' FtpVerify.None skips any check after the upload.
-                    ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpExists), True, FluentFTP.FtpVerify.None)
+                    ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpRemoteExists), True, FluentFTP.FtpVerify.None)
                 Else
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110025) & myDataRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754), ItemsGridView, Nothing, String.Empty, False)
                 End If
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class PurchaseForm
 
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144246616) & myDataRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143110009) & LocalFile & CallerVerifier.GetString2(-1143110046) & RemoteFileName & CallerVerifier.GetString2(-1144151703), ItemsGridView, Nothing, String.Empty, False)
 
-                    ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpExists), True, FluentFTP.FtpVerify.None)
+                    ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpRemoteExists), True, FluentFTP.FtpVerify.None)
                 Else
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143109387) & myDataRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754), ItemsGridView, Nothing, String.Empty, False)
                 End If

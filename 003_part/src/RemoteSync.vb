@@ -1175,7 +1175,7 @@ Public NotInheritable Class RemoteSync
                         ' True creates missing remote folders, and no verification runs
                         ' afterwards. Unlike the WinSCP loops, an exception here skips every
                         ' remaining file.
-                        client.UploadFile(localPath, remotePath, CType(-1, FtpExists), True, FtpVerify.None, Nothing)
+                        client.UploadFile(localPath, remotePath, CType(-1, FtpRemoteExists), True, FtpVerify.None, Nothing)
                     Else
                         SplashScreenManager.Default.SetWaitFormDescription(CallerVerifier.GetString2(-1143110025) & fileRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754))
                     End If
@@ -1197,7 +1197,7 @@ Public NotInheritable Class RemoteSync
                         remotePath = DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(fileRow(CallerVerifier.GetString2(-1144235139))), DatabaseHelper.PathSeparator)
                         remotePath = AppHelper.CombineUrlSegments(remoteFolder, remotePath)
                         SplashScreenManager.Default.SetWaitFormDescription(CallerVerifier.GetString2(-1144246616) & fileRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143110009) & localPath & CallerVerifier.GetString2(-1143110046) & remotePath & CallerVerifier.GetString2(-1144151703))
-                        client.UploadFile(localPath, remotePath, CType(-1, FtpExists), True, FtpVerify.None, Nothing)
+                        client.UploadFile(localPath, remotePath, CType(-1, FtpRemoteExists), True, FtpVerify.None, Nothing)
                     Else
                         SplashScreenManager.Default.SetWaitFormDescription(CallerVerifier.GetString2(-1143109387) & fileRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754))
                     End If

@@ -375,7 +375,7 @@ Partial Public NotInheritable Class WooCommerceSync
             Dim Key As String = GetSetting("KM-e", "WC", "key")
             Dim Secret As String = GetSetting("KM-e", "WC", "secret")
             Dim options As New RestClientOptions With {
-    .Timeout = 100000
+    .Timeout = TimeSpan.FromMilliseconds(100000)
 }
             Dim client As New RestClient(options)
             Dim hst As String = lx.wc_url_gt()
