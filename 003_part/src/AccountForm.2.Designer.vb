@@ -9,7 +9,7 @@ Partial Class AccountForm
     Friend WithEvents ToolBarManager As DevExpress.XtraBars.BarManager
     Friend WithEvents MainToolBar As DevExpress.XtraBars.Bar
     Friend WithEvents SecondToolBar As DevExpress.XtraBars.Bar
-    Friend WithEvents ThirdToolBar As DevExpress.XtraBars.Bar
+    Friend WithEvents StatusToolBar As DevExpress.XtraBars.Bar
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
@@ -67,7 +67,7 @@ Partial Class AccountForm
     Friend WithEvents DetailGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DetailHeaderLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MonthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RowContextMenu As ContextMenuStrip
     Friend WithEvents DeleteMenuItem As ToolStripMenuItem
     Friend WithEvents DeleteSeparator As ToolStripSeparator

@@ -98,8 +98,8 @@ Partial Public NotInheritable Class AccountForm
 
     Private Sub DisableActionButtons()
         Try
-            _buttonNine.Enabled = False
-            _buttonEleven.Enabled = False
+            ClearButton.Enabled = False
+            RepairButton.Enabled = False
             PrintButton.Enabled = False
         Catch
         End Try
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class AccountForm
                 ' 60 * 1000 = 300000. From 35792 upward the result exceeds Int32. The exception is
                 ' swallowed and the timer stays off.
                 _pollTimer.Interval = _pageIndex * 60 * 1000
-                _statusItem.SuperTip = GridHelper.BuildSuperToolTip(TranslationModule.Translate(CallerVerifier.GetString2(-1142857062)), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142857145)), _pageIndex), TranslationModule.Translate(CallerVerifier.GetString2(-1142503217)), False)
+                StatusItem.SuperTip = GridHelper.BuildSuperToolTip(TranslationModule.Translate(CallerVerifier.GetString2(-1142857062)), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142857145)), _pageIndex), TranslationModule.Translate(CallerVerifier.GetString2(-1142503217)), False)
                 _pollTimer.Enabled = True
             End If
         Catch
@@ -128,11 +128,11 @@ Partial Public NotInheritable Class AccountForm
     Private Sub UpdateStatusItem()
         Try
             If _pollTimer.Enabled Then
-                _statusItem.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142857180)), _pageIndex)
-                _statusItem.Glyph = ImageResources.GetBitmap453()
+                StatusItem.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142857180)), _pageIndex)
+                StatusItem.Glyph = ImageResources.GetBitmap453()
             Else
-                _statusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142856765))
-                _statusItem.Glyph = ImageResources.GetBitmap203()
+                StatusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142856765))
+                StatusItem.Glyph = ImageResources.GetBitmap203()
             End If
         Catch
         End Try
@@ -140,8 +140,8 @@ Partial Public NotInheritable Class AccountForm
 
     Private Sub ShowBusyStatus()
         Try
-            _statusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142856802))
-            _statusItem.Glyph = ImageResources.LoadBitmap112()
+            StatusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142856802))
+            StatusItem.Glyph = ImageResources.LoadBitmap112()
         Catch
         End Try
     End Sub
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class AccountForm
     ''' <summary>
     ''' A double-click flips the timer state and refreshes the caption to match.
     ''' </summary>
-    Private Sub OnStatusItemDoubleClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles _statusItem.ItemDoubleClick
+    Private Sub OnStatusItemDoubleClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles StatusItem.ItemDoubleClick
         Try
             If _pollTimer.Enabled = True Then
                 _pollTimer.Enabled = False
@@ -207,9 +207,9 @@ Partial Public NotInheritable Class AccountForm
                 TypeLookup.EditValue = TypeLookup.Properties.GetDataSourceValue(TypeLookup.Properties.ValueMember, 0)
                 OwnerLookup.EditValue = OwnerLookup.Properties.GetDataSourceValue(OwnerLookup.Properties.ValueMember, 0)
 
-                _lookUpFive.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
-                GridHelper.BindLookUpFromFile(_lookUpFive, CStr(_lookUpFive.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, CByte(12))
-                _lookUpFive.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
+                CopyFromLookup.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
+                GridHelper.BindLookUpFromFile(CopyFromLookup, CStr(CopyFromLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, CByte(12))
+                CopyFromLookup.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
             End If
         Catch
         End Try

@@ -123,7 +123,7 @@ Partial Class AccountForm
         Me.FirstTabLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NameTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ApplyButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.RefreshTimer = New System.Windows.Forms.Timer(Me.components)
+        Me._pollTimer = New System.Windows.Forms.Timer(Me.components)
         CType(Me.MainGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainGroup.SuspendLayout()
         CType(Me.SearchTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1333,7 +1333,7 @@ Partial Class AccountForm
         '
         'RefreshTimer
         '
-        Me.RefreshTimer.Interval = 10000
+        Me._pollTimer.Interval = 10000
         '
         'AccountForm
         '

@@ -17,11 +17,9 @@ Partial Public NotInheritable Class AllocationForm3
     Friend WithEvents _contactEmailTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _reviewButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _fifthTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _codeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _codeEditLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _notesTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _notesLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _totalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _priceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _priceTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _taxLabel As DevExpress.XtraEditors.LabelControl

@@ -31,7 +31,7 @@ Partial Class AppointmentEditForm
     Friend WithEvents StatusLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RegionLookup As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents RegionGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents InfoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RegistrationLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CategoryLookup As DevExpress.XtraEditors.LookUpEdit
@@ -51,7 +51,7 @@ Partial Class AppointmentEditForm
     Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents ActiveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CodeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DetailTabs As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents GeneralTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton

@@ -17,64 +17,6 @@ Partial Public NotInheritable Class AppointmentEditForm
     'Vyžadováno návrhářem formulářů systému Windows
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses follow these fields, so assigning a different control to one
-    ''' moves its handlers to the new instance.
-    ''' </summary>
-    Friend WithEvents _searchGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _primarySearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView10 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
-    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents _secondaryBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _refreshItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents BarDockControl2 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SearchLookUpEdit2 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents SearchLookUpEdit3 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _customerSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView6 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _clearButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents LookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _typeLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _typeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _periodLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _startTimeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents TimeEdit2 As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents DateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents btnRefreshGrid As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnSaveGrid As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnDelGrid As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents btnCopyGrid As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ButtonO As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView7 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents BarCheckItem1 As DevExpress.XtraBars.BarCheckItem
 
     Dim _selectedIndex As integer = 0
     ''' <summary>

@@ -92,7 +92,7 @@ Partial Public NotInheritable Class BarGridForm
       ' The stored setting defaults to 0 when missing. CLng throws on a non-numeric stored value,
       ' and the Catch below reports it.
       FormLauncher.LastTicks = CLng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142442177), 0))
-      Me.editItem2.EditValue = FormLauncher.LastTicks
+      Me.EditValueItem.EditValue = FormLauncher.LastTicks
 
       GridHelper.LoadGridLayoutForForm(Me, Me.GridView1)
 

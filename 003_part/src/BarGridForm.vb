@@ -11,105 +11,105 @@ Partial Public NotInheritable Class BarGridForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents bar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents buttonItem1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents buttonItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents checkItem1 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents checkItem2 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents staticItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents bbi_alert_recovery_after_20_gun_done As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_add_kunye_alert_recovery_after_30_gun_done As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents bbi_check_edit_show_all_trendyol As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents bbi_label_recovery_info_bg_texts As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents bar2 As DevExpress.XtraBars.Bar
-    Friend WithEvents dock1 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents dock2 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents dock3 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents dock4 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents checkItem3 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents bar3 As DevExpress.XtraBars.Bar
-    Friend WithEvents buttonItem3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents gridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents gridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents buttonItem4 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents checkItem4 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents buttonItem5 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents editItem As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents comboBoxRepository As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Friend WithEvents buttonItem6 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents subItem1 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents checkItem5 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents subItem2 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents buttonItem7 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents buttonItem8 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents checkItem6 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents checkItem7 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents checkItem8 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents contextMenuStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents menuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents subItem3 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents buttonItem9 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents buttonItem10 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents buttonItem11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents buttonItem12 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents separator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem13 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem16 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem17 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem18 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem19 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem22 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem23 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem24 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents separator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem25 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem26 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem27 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem28 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator8 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem31 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem32 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator9 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents separator10 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem33 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem34 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem35 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator11 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem36 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents editItem2 As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents textEditRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents menuItem37 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem38 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem39 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem40 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem41 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem42 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator13 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents separator14 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem43 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents separator15 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents menuItem44 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents menuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl2 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl3 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents bbi_btn_select_load_backup_event As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents MainMenuBar As DevExpress.XtraBars.Bar
+    Friend WithEvents bbi_btn_refresh_info As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents grid_control_notepad_events As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView_notepad_events As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents bbi_check_edit_info_donen_fatura As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_check_edit_show_all_pttavm As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents bbi_add_flan As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_lookupedit_info_all_kalite_kontrol_sinifi As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents bbi_btn_open_event_notepad As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_recovery As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bbi_check_edit_show_all_hepsiburada As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents bbi_ekran_recovery As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bbi_btn_recovery_kab_checks As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_btn_sonduzenleme As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarCheckItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarCheckItem2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents bbi_btn_event_fly As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DüzenleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_new As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_preview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bbi_recovery_events As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bbi_btn_stok_sifir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_btn_select_kab_stok_recovery As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbi_btn_select_barkod_duzelt As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_send_to_trash As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_open_kdvsiz_stok_name_duzelt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaylaşToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_pencere_event_detail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_mail_event_detail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_whatsapp_web_event_detail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_events_donen_fatura_alert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_events_kab_check_alert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_siparis_request_alert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_flan_sendto_pallet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AktarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_aktar_bilgileri_kopyala As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_aktar_excel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_aktar_dosya_bulutu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FotoğraflarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_event_photos_anadolu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItemGek As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemGel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_aktar_8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_aktar_9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemGem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_aktar_11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_aktar_12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_aktar_13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_last_edit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_last_edit_pencere As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_last_edit_note As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_paylas_pencere_withdashes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_whatsapp_web As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_last_edit_alert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_donen_fatura_alert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_kab_check_alert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem_last_edit_dosya_bulutu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditValueItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents TextEditor As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents YenileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_scanned As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReorootToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TümünüSeçToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KaysetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_clear_events As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ŞablonAlertsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DeliverxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem_paylas_show_delivery_cards As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents gridSplitContainer As DevExpress.XtraGrid.GridSplitContainer
 
     Private _resolvedText As String
@@ -165,23 +165,23 @@ Partial Public NotInheritable Class BarGridForm
         ' showItem2 drives buttonItem2, but showItem6 drives buttonItem4 and showItem7 drives
         ' buttonItem1. Keep this mapping in step with the constructor signature.
         BarItem17.Visibility = GridHelper.BoolToIndex(showItem1)
-        buttonItem2.Visibility = GridHelper.BoolToIndex(showItem2)
+        bbi_add_kunye_alert_recovery_after_30_gun_done.Visibility = GridHelper.BoolToIndex(showItem2)
         BarItem19.Visibility = GridHelper.BoolToIndex(showItem3)
         BarItem20.Visibility = GridHelper.BoolToIndex(showItem4)
         BarItem21.Visibility = GridHelper.BoolToIndex(showItem5)
-        buttonItem4.Visibility = GridHelper.BoolToIndex(showItem6)
-        buttonItem1.Visibility = GridHelper.BoolToIndex(showItem7)
+        bbi_check_edit_info_donen_fatura.Visibility = GridHelper.BoolToIndex(showItem6)
+        bbi_alert_recovery_after_20_gun_done.Visibility = GridHelper.BoolToIndex(showItem7)
 
         ' MultiSelectMode below only changes behaviour when MultiSelect is True. With multiSelect
         ' False, a single row or cell is selected whichever mode is set.
-        gridView.OptionsSelection.MultiSelect = multiSelect
+        GridView_notepad_events.OptionsSelection.MultiSelect = multiSelect
 
         ' RowSelect selects whole rows. CellSelect lets the user select blocks of individual cells
         ' across rows and columns.
         If rowSelect Then
-            gridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
+            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
-            gridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
 
         ' This runs last, after InitializeComponent, so the designer's size and location cannot

@@ -60,53 +60,6 @@ Partial Public NotInheritable Class BatchPostingForm
     ''' <summary>
     ''' WithEvents attaches any Handles clauses again each time one of these fields is assigned.
     ''' </summary>
-    Friend WithEvents MainTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents OptionsTabPage2 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents NotesMemo2 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents MainTabControl2 As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents MainGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents ApplyButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents PathLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ImportProgress2 As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents ProgressLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ThemeChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents StartDate2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents StartDateLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents EnableCheck2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents BrowseButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents BrowseLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SecondaryChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents SecondaryLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ThirdChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents OptionCheck2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents OptionsGroup2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents OptionsLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents PathText2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents FourthChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents FourthLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FifthLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FilterText2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents FilterLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SixthLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SecondText2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ShowLog2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ExtraCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents EndDate2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents EndDateLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ModeChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ModeLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LevelChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents LevelLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AutoStartCheck2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents MinimizeCheck2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ServerText2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ServerLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LanguageChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents LanguageLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ProfileChoice2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ProfileLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ExtraLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ExtraChoice2 As DevExpress.XtraEditors.LookUpEdit
 #End Region 'Deklarasi Kontrol
 
     Private _components As System.ComponentModel.IContainer

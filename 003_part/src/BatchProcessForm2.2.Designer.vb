@@ -23,7 +23,7 @@ Partial NotInheritable Class BatchProcessForm2
     Friend WithEvents ToolbarButtonSeven As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButtonEight As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetCloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SearchTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CaptionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ValueTextBox As DevExpress.XtraEditors.TextEdit
@@ -33,7 +33,7 @@ Partial NotInheritable Class BatchProcessForm2
     Friend WithEvents StatusCaptionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CodeTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ToolbarButtonNine As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetDetailsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents FilterTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FilterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ResultsGroup As DevExpress.XtraEditors.GroupControl
@@ -45,7 +45,7 @@ Partial NotInheritable Class BatchProcessForm2
     Friend WithEvents DiscountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TotalTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents PhoneLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetCountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ItemSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents MainGridView As DevExpress.XtraGrid.Views.Grid.GridView

@@ -11,41 +11,42 @@ Imports System.Data.SqlClient
 Partial Public NotInheritable Class BatchProcessForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents sortMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents filterMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents noteTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents zipTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents commentMemoEdit As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents commentLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cityTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents streetTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents addressLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents addressGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents resetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents printPreviewButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents exitButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents contextEditMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextSeparatorTwo As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents contextDeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextSeparatorThree As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents contextRefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents applyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents refreshBarItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ownerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents statusLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents clearButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents contextOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextViewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextPrintMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextExportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextMailMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextArchiveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextCloseMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents undoButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents redoButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents gridSplitter As DevExpress.XtraGrid.GridSplitContainer
+    Friend WithEvents GetSecondMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSearchEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNotesMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetCaptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetFilterEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetValueEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents HeaderGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LookupButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetRefreshBarItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PdfBarItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetExportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetExportSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetPrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetPrintSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetDeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetCancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetAddBarItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetNotesLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetValueLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSaveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetRowMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetColumnMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetFilterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSortMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetGroupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSummaryMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditBarItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetExcelBarItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetGridSplitContainer As DevExpress.XtraGrid.GridSplitContainer
     Friend WithEvents contextHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetTotalLabel As DevExpress.XtraEditors.LabelControl
 
     Private Sub HandleFormClosed(sender As Object,
                    e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

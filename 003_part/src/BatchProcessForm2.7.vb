@@ -204,7 +204,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     End Function
 #End Region
 
-    Private Async Sub SaveRecord(sender As Object, e As ItemClickEventArgs)
+    Private Async Sub SavePendingRecord(sender As Object, e As ItemClickEventArgs)
         Try
             ' Closing the editor first pushes the cell being typed into the row. Otherwise that
             ' last edit would be left out of the save.

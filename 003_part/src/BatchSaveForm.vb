@@ -13,46 +13,6 @@ Partial Public NotInheritable Class BatchSaveForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets handlers bind to these controls with Handles clauses. Reassigning a field
-    ''' moves those handlers to the new instance.
-    ''' </summary>
-    Friend WithEvents _mainTabs As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _detailsPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _reportPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _queryMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _countLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _footerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sourceLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _sourceGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _resultEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _resultLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _detailsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _pathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _pathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents _progressGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _progressCaption As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _modeRadio As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents _clearButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _exitButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _formatRadio As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents _autoCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _gridGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _dataGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _dataView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _gridCaption As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _targetLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _includeCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _startTimeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents _startDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _startDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _startTimeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _typeLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _overwriteCheck As DevExpress.XtraEditors.CheckEdit
 
 #Region " Declarations "
 

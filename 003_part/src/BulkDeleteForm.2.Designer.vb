@@ -1,14 +1,14 @@
 Partial Public NotInheritable Class BulkDeleteForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents SummaryMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents MainTabs As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents SummaryTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ExportProgress As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents HistoryTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents RecordsGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents RecordsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RecordsView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RowContextMenu As ContextMenuStrip
     Friend WithEvents ExportMenuItem As ToolStripMenuItem
     Friend WithEvents PrintMenuItem As ToolStripMenuItem
@@ -36,18 +36,18 @@ Partial Public NotInheritable Class BulkDeleteForm
     Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ImportGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ImportButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TemplateGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ValidateButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents FormatLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents FormatLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents EncodingLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TemplateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DelimiterLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents DelimiterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PreviewButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents OpenButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CategoryButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TemplateSaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents UndoButton As DevExpress.XtraEditors.SimpleButton
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class BulkDeleteForm
     Friend WithEvents IncludeHeaderCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents AutoSaveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents OptionsLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TemplateLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ResizeButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SettingsTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents SettingsGroup As DevExpress.XtraEditors.GroupControl

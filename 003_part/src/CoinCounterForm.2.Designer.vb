@@ -1,50 +1,50 @@
 Partial Public NotInheritable Class CoinCounterForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents spinEdit1 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents pictureEdit1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents pictureEdit2 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit2 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents pictureEdit3 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit3 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents pictureEdit4 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit4 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents pictureEdit5 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit5 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents pictureEdit6 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit6 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents pictureEdit7 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit7 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents simpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton6 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton7 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton8 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton9 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton12 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton13 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton14 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton16 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents pictureEdit8 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit8 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents simpleButton17 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton18 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents pictureEdit9 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit9 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents simpleButton19 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton20 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SpinEdit01 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PictureEdit01 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PictureEdit02 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit02 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PictureEdit03 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit03 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PictureEdit04 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit04 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PictureEdit05 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit05 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PictureEdit06 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit06 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PictureEdit07 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit07 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Button01 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button02 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button03 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button04 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button05 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button06 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button07 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button08 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button09 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button13 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button15 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button16 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit08 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit08 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Button17 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button18 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit09 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpinEdit09 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Button19 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents pictureEdit10 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents spinEdit10 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents simpleButton21 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents simpleButton22 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button21 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button22 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents pictureEdit11 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents spinEdit11 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents simpleButton23 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Button23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents tenCentMinusButton As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -8,17 +8,17 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class ConfigurationForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _regionLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _regionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _currencyLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _languageLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _themeLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _formatLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _formatLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _noteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _optionsTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _optionsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _printerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetMarginLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetScaleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetOrientationLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetScaleLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDensityLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SetSourceLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDensityLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSourceLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SetOptionsTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetOptionsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetModeLookUp As DevExpress.XtraEditors.LookUpEdit
 
     Private Sub OnCloseClicked(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Me.Close()

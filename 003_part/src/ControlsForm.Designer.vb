@@ -45,7 +45,7 @@ Partial Public NotInheritable Class ControlsForm
     Friend WithEvents CheckEdit42 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CheckEdit43 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents TextEdit44 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl45 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents labelControl10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit46 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl47 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit48 As DevExpress.XtraEditors.TextEdit

@@ -8,66 +8,6 @@ Partial Public NotInheritable Class ControlsForm
     'Requerido por el Diseñador de Windows Forms
     Private _components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Handles clauses follow whatever instance is assigned to these WithEvents fields, so
-    ''' reassigning a field moves its event handlers to the new control.
-    ''' </summary>
-    Friend WithEvents _groupFilters As GroupControl
-    Friend WithEvents _labelFilterName As LabelControl
-    Friend WithEvents _comboFilterItems As CheckedComboBoxEdit
-    Friend WithEvents _labelHint As Label
-    Friend WithEvents _labelNote As Label
-    Friend WithEvents _dateFrom As DateEdit
-    Friend WithEvents _dateTo As DateEdit
-    Friend WithEvents _groupDates As GroupControl
-    Friend WithEvents _buttonBrowse As SimpleButton
-    Friend WithEvents _textFileName As TextEdit
-    Friend WithEvents _labelFileName As LabelControl
-    Friend WithEvents _labelDestination As LabelControl
-    Friend WithEvents _progressExport As ProgressBarControl
-    Friend WithEvents _buttonStart As SimpleButton
-    Friend WithEvents _buttonStop As SimpleButton
-    Friend WithEvents _buttonClose As SimpleButton
-    Friend WithEvents _labelProgress As LabelControl
-    Friend WithEvents _comboColumns As CheckedComboBoxEdit
-    Friend WithEvents _groupOptions As GroupControl
-    Friend WithEvents _tabPages As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _tabDetails As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _memoLog As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _buttonAddTab As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textTabName As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelTabName As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTabOrder As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _comboTabSources As CheckedComboBoxEdit
-    Friend WithEvents _labelSources As LabelControl
-    Friend WithEvents _comboSheets As CheckedComboBoxEdit
-    Friend WithEvents _buttonRemove As SimpleButton
-    Friend WithEvents _labelSheets As LabelControl
-    Friend WithEvents _comboRegions As CheckedComboBoxEdit
-    Friend WithEvents _labelRegions As LabelControl
-    Friend WithEvents _comboYears As CheckedComboBoxEdit
-    Friend WithEvents _groupSummary As GroupControl
-    Friend WithEvents _buttonRefresh As SimpleButton
-    Friend WithEvents _textSearch As TextEdit
-    Friend WithEvents _labelSearch As LabelControl
-    Friend WithEvents _buttonSave As SimpleButton
-    Friend WithEvents _textOutputPath As TextEdit
-    Friend WithEvents _labelOutputPath As LabelControl
-    Friend WithEvents _checkIncludeHeaders As CheckEdit
-    Friend WithEvents _checkIncludeTotals As CheckEdit
-    Friend WithEvents _textPrefix As TextEdit
-    Friend WithEvents _labelPrefix As LabelControl
-    Friend WithEvents _textSuffix As TextEdit
-    Friend WithEvents _labelSuffix As LabelControl
-    Friend WithEvents _textSeparator As TextEdit
-    Friend WithEvents _labelSeparator As LabelControl
-    Friend WithEvents _labelNotes As LabelControl
-    Friend WithEvents _checkAutoOpen As CheckEdit
-    Friend WithEvents _groupFormat As GroupControl
-    Friend WithEvents _checkZip As CheckEdit
-    Friend WithEvents _groupDestination As GroupControl
-    Friend WithEvents _labelWarning As Label
-    Friend WithEvents _buttonRun As SimpleButton
 
     Dim _currentPage As Integer
     Dim _lastGroupCount As Integer

@@ -8,7 +8,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 
 #End Region
 
-Partial Public Module DataAccess
+Partial Public NotInheritable Class DataAccess
 
 #Region "LookUp"
 
@@ -16,7 +16,7 @@ Partial Public Module DataAccess
     ''' Rebinds a lookup editor to the rows of the query. Column setup runs only while the editor
     ''' has no visible columns, so later calls reuse the existing columns.
     ''' </summary>
-    Public Sub LoadLookUpEdit(ByVal lookUp As RepositoryItemLookUpEdit, ByVal query As String, ByVal valueField As String, ByVal displayField As String,
+    Public Shared Sub LoadLookUpEdit(ByVal lookUp As RepositoryItemLookUpEdit, ByVal query As String, ByVal valueField As String, ByVal displayField As String,
                    ByVal connectionString As String, ByVal extraColumns As String, ByVal autoSearch As Boolean, ByVal maxRows As Byte)
         Try
             Dim table As New DataTable
@@ -86,7 +86,7 @@ Partial Public Module DataAccess
         End Try
     End Sub
 
-    Public Sub LoadSearchLookUpEdit(ByVal lookUp As RepositoryItemSearchLookUpEdit, ByVal view As GridView, ByVal query As String, ByVal valueField As String,
+    Public Shared Sub LoadSearchLookUpEdit(ByVal lookUp As RepositoryItemSearchLookUpEdit, ByVal view As GridView, ByVal query As String, ByVal valueField As String,
                    ByVal displayField As String, ByVal connectionString As String, ByVal columnList As String, ByVal allowSearch As Boolean)
         Try
             Dim reader As SqlClient.SqlDataReader
@@ -119,4 +119,4 @@ Partial Public Module DataAccess
 
 #End Region
 
-End Module
+End Class

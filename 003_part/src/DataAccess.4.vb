@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository
 Imports Microsoft.Win32
 
-Partial Public Module DataAccess
+Partial Public NotInheritable Class DataAccess
 
 #Region "ExecuteScalar"
   ''' <summary>
@@ -12,7 +12,7 @@ Partial Public Module DataAccess
   ''' overflow, and only SqlException is caught. No rows gives Nothing, which Convert.ToInt16 turns
   ''' into 0.
   ''' </summary>
-  Public Function ExecuteScalarToInt16(ByVal SQL_Command As String, ByVal SQLConnection As SqlClient.SqlConnection, ByVal Time_Out As Integer) As Int32
+  Public Shared Function ExecuteScalarToInt16(ByVal SQL_Command As String, ByVal SQLConnection As SqlClient.SqlConnection, ByVal Time_Out As Integer) As Int32
     Dim com As New SqlCommand(SQL_Command, SQLConnection)
     Dim Value As Object
     Try
@@ -37,7 +37,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarInt(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Int32
+  Public Shared Function ExecuteScalarInt(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Int32
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
     Dim com As New SqlCommand(sql_command, con)
     Dim Value As Object
@@ -64,7 +64,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarToByteFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Byte
+  Public Shared Function ExecuteScalarToByteFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Byte
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
     Dim com As New SqlCommand(sql_command, con)
     Dim Value As Object
@@ -90,7 +90,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarToByte(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection, ByVal Time_Out As Integer) As Byte
+  Public Shared Function ExecuteScalarToByte(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection, ByVal Time_Out As Integer) As Byte
     Dim com As New SqlCommand(sql_command, SQLConnection)
     Dim Value As Object
     Try
@@ -115,7 +115,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarToCheckedByte(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection, ByVal Time_Out As Integer) As Byte
+  Public Shared Function ExecuteScalarToCheckedByte(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection, ByVal Time_Out As Integer) As Byte
     Dim com As New SqlCommand(sql_command, SQLConnection)
     Dim Value As Object
     Try
@@ -142,7 +142,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarObject(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Object
+  Public Shared Function ExecuteScalarObject(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Object
     Dim sqlCommand1 As New SqlCommand(sql_command, SQLConnection)
     ' On SqlException this stays DBNull.Value. With no rows, ExecuteScalar returns Nothing, so
     ' callers must handle both.
@@ -160,7 +160,7 @@ Partial Public Module DataAccess
     End Try
     Return oReturn
   End Function
-  Public Function ExecuteScalarObjectFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String) As Object
+  Public Shared Function ExecuteScalarObjectFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String) As Object
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
     Dim com As New SqlCommand(sql_command, con)
     Dim oReturn As Object = DBNull.Value
@@ -179,7 +179,7 @@ Partial Public Module DataAccess
   End Function
 
 
-  Public Function ExecuteScalarToBool(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Boolean
+  Public Shared Function ExecuteScalarToBool(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Boolean
     Dim sqlCommand1 As New SqlCommand(sql_command, SQLConnection)
     Dim oReturn As Boolean = False
     ExecuteScalarToBool = False
@@ -198,7 +198,7 @@ Partial Public Module DataAccess
     Return ExecuteScalarToBool
   End Function
 
-  Public Function ExecuteScalarBoolToIntFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String) As Integer
+  Public Shared Function ExecuteScalarBoolToIntFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String) As Integer
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
     Dim com As New SqlCommand(sql_command, con)
     Dim oReturn As Boolean = False
@@ -220,7 +220,7 @@ Partial Public Module DataAccess
     Return ExecuteScalarBoolToIntFromConnString
   End Function
 
-  Public Function CheckExistsInTable(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Integer
+  Public Shared Function CheckExistsInTable(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Integer
     ' NULLIF(x, NULL) always yields x, because a comparison with NULL is never true. sql_command
     ' must therefore be an expression that is valid inside SELECT (...), for example a
     ' parenthesised "SELECT COUNT(*) ..." subquery.
@@ -245,7 +245,7 @@ Partial Public Module DataAccess
     Return CheckExistsInTable
   End Function
 
-  Public Function ExecuteScalarToSingle(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Single
+  Public Shared Function ExecuteScalarToSingle(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Single
     Dim newSqlQuery As String = "SELECT NULLIF(" & sql_command & ",null)"
     Dim com As New SqlCommand(newSqlQuery, SQLConnection)
     Dim intValue As Object
@@ -271,7 +271,7 @@ Partial Public Module DataAccess
       End If
     End Try
   End Function
-  Public Function ExecuteScalarToSingleOrDefault(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Single
+  Public Shared Function ExecuteScalarToSingleOrDefault(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Single
     Dim newSqlQuery As String = "SELECT NULLIF(" & sql_command & ",null)"
     Dim com As New SqlCommand(newSqlQuery, SQLConnection)
     Dim intValue As Object
@@ -299,7 +299,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarToInt32(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Integer
+  Public Shared Function ExecuteScalarToInt32(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As Integer
     Dim newSqlQuery As String = "SELECT NULLIF(" & sql_command & ",null)"
     Dim com As New SqlCommand(newSqlQuery, SQLConnection)
     Dim intValue As Object
@@ -326,7 +326,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteScalarToString(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As String
+  Public Shared Function ExecuteScalarToString(ByVal sql_command As String, ByVal SQLConnection As SqlClient.SqlConnection) As String
     Dim newSqlQuery As String = " SELECT NULLIF(" & sql_command & ",null)"
     Dim com As New SqlCommand(newSqlQuery, SQLConnection)
     Dim strValue As Object
@@ -353,7 +353,7 @@ Partial Public Module DataAccess
 
 #End Region
 #Region "Fill DataTable"
-  Public Function FillDataTable(ByVal sql_command As String, ByVal Tablename As String, ByVal SQLConnection As SqlClient.SqlConnection) As DataTable
+  Public Shared Function FillDataTable(ByVal sql_command As String, ByVal Tablename As String, ByVal SQLConnection As SqlClient.SqlConnection) As DataTable
     Dim xoReturn As DataTable
     Try
       DataAccess2.SetControlsEnabled(False)
@@ -377,7 +377,7 @@ Partial Public Module DataAccess
     Return xoReturn
   End Function
 
-  Public Function ReadDataTable(ByVal sql_command As String, ByVal Tablename As String, ByVal SqlCm As SqlCommand) As DataTable
+  Public Shared Function ReadDataTable(ByVal sql_command As String, ByVal Tablename As String, ByVal SqlCm As SqlCommand) As DataTable
     Dim newSqlQuery As String
     Try
       ' SqlCm must already carry an open connection. Any exception, including a Nothing command,
@@ -398,7 +398,7 @@ Partial Public Module DataAccess
     Return ReadDataTable
   End Function
 
-  Public Function FillDataTableFromConnString(ByVal sql_command As String, ByVal Tablename As String, ByVal ConnectToSql As String) As DataTable
+  Public Shared Function FillDataTableFromConnString(ByVal sql_command As String, ByVal Tablename As String, ByVal ConnectToSql As String) As DataTable
     Dim adpt As SqlDataAdapter
     Dim ds As DataSet
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
@@ -420,7 +420,7 @@ Partial Public Module DataAccess
 #End Region
   '------------------------------------------------------------------ Create SqlReader Object ------------------------------------------------------------------
 #Region "Create SQLREADER Object"
-  Function OpenReader(ByVal cx As String, ByVal SQL_Command As String) As SqlClient.SqlDataReader
+  Shared Function OpenReader(ByVal cx As String, ByVal SQL_Command As String) As SqlClient.SqlDataReader
     Try
       Dim con As New SqlClient.SqlConnection(cx)
       Dim com As New SqlClient.SqlCommand(SQL_Command, con)
@@ -435,7 +435,7 @@ Partial Public Module DataAccess
 
 
   '---------------------------------------------------------------- Execute SQL with Transaction ----------------------------------------------------------------------
-  Public Function ExecuteBatchWithProgress(ByVal CN As SqlClient.SqlConnection, ByVal Parent As DevExpress.XtraEditors.XtraForm, ByVal strSQL As String,
+  Public Shared Function ExecuteBatchWithProgress(ByVal CN As SqlClient.SqlConnection, ByVal Parent As DevExpress.XtraEditors.XtraForm, ByVal strSQL As String,
                                             ByVal is_newID As Boolean, ByVal lstr As List(Of String), ByVal vNewRCD As Integer, Pb As DevExpress.XtraBars.BarEditItem, ProcessCaption As String, ByVal rProgressBar As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar, Percent As Boolean) As Integer
     Dim Sqlcm As SqlClient.SqlCommand
     Dim nError As Integer
@@ -521,7 +521,7 @@ Partial Public Module DataAccess
     End Try
   End Function
 
-  Public Function ExecuteBatchWithDataTable(ByVal CN As SqlClient.SqlConnection, ByVal Parent As DevExpress.XtraEditors.XtraForm, ByVal strSQL As String,
+  Public Shared Function ExecuteBatchWithDataTable(ByVal CN As SqlClient.SqlConnection, ByVal Parent As DevExpress.XtraEditors.XtraForm, ByVal strSQL As String,
                             ByVal is_newID As Boolean, ByVal lstr As List(Of String), ByVal vNewRCD As Integer, dtGrid As DataTable) As Integer
     Dim Sqlcm As SqlClient.SqlCommand
     Dim nError As Integer
@@ -615,7 +615,7 @@ Partial Public Module DataAccess
 
 #End Region
 #Region "GetRegistity"
-  Function GetSelectableNames(ByVal ConnectionName As String, ByVal sString As Boolean) As List(Of String)
+  Shared Function GetSelectableNames(ByVal ConnectionName As String, ByVal sString As Boolean) As List(Of String)
     Try
       Dim vStringDefault As New List(Of String)({"EveryOne", "Creator", "Programmer", "Public"})
       Dim RoleID As String = ReadPrimaryValue()
@@ -661,4 +661,4 @@ Partial Public Module DataAccess
 #End Region
 
 
-End Module
+End Class

@@ -5,9 +5,6 @@ Imports System.Data.SqlClient
 
 Partial Public NotInheritable Class DataAccess
 
-    Public Shared FalseText As String
-    Public Shared ExportFolderName As String
-    Public Shared LogFolderName As String
 
 #Region "Baru"
 

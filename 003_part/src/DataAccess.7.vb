@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Partial Public Module DataAccess
+Partial Public NotInheritable Class DataAccess
 
 #Region "Các hàm ghi toàn bộ CSDL ra DataTable"
     ''' <summary>
@@ -8,7 +8,7 @@ Partial Public Module DataAccess
     ''' Nếu có lỗi, hàm trả lại một dòng dữ liệu mới chưa ghi.
     ''' </summary>
     ''' <remarks></remarks>
-    Public Function ReadControlValuesToRow(ByVal f As Form, ByVal FieldNames As ArrayList, ByVal ValueMember As String,
+    Public Shared Function ReadControlValuesToRow(ByVal f As Form, ByVal FieldNames As ArrayList, ByVal ValueMember As String,
                        ByVal DisplayMember As String, ByVal id As Integer) As DataRow
         Dim i As Integer
         'Copy dữ liệu từ Form vào Datarow.
@@ -49,7 +49,7 @@ Partial Public Module DataAccess
     ''' </summary>
     ''' <param name="cb"></param>
     ''' <remarks></remarks>
-    Public Sub ReloadComboBoxBinding(ByVal cb As ComboBox)
+    Public Shared Sub ReloadComboBoxBinding(ByVal cb As ComboBox)
         Try
             Dim Key As Integer = IIf(IsDBNull(cb.SelectedValue), 0, cb.SelectedValue) ' Trường hợp cb.SelectedValue = DBNull.Value sẽ biến chuyển nó thành 0
             BindComboBox(cb, cb.Tag, cb.ValueMember, cb.DisplayMember)
@@ -67,7 +67,7 @@ Partial Public Module DataAccess
     ''' <param name="f"></param>
     ''' <param name="query"></param>
     ''' <remarks></remarks>
-    Public Sub ApplyHighlightColors(ByVal f As Form, ByVal query As String, ByVal FieldNames As List(Of Control), ctrl As ProcessingState.ColumnLists)
+    Public Shared Sub ApplyHighlightColors(ByVal f As Form, ByVal query As String, ByVal FieldNames As List(Of Control), ctrl As ProcessingState.ColumnLists)
         Dim i As Integer
         Try
             For i = 0 To FieldNames.Count - 1
@@ -89,7 +89,7 @@ Partial Public Module DataAccess
     ''' <param name="SoLuong">Số lượng phần tử sẽ tạo ra</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CreateBlankStrings(ByVal SoLuong As Integer) As List(Of String)
+    Public Shared Function CreateBlankStrings(ByVal SoLuong As Integer) As List(Of String)
         Dim RowId As New List(Of String)
         For i = 1 To SoLuong
             RowId.Add(CallerVerifier.GetString2(-1144224437))
@@ -102,7 +102,7 @@ Partial Public Module DataAccess
     ''' <param name="StringList"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function AreAllFilled(ByVal StringList As List(Of String)) As Boolean
+    Public Shared Function AreAllFilled(ByVal StringList As List(Of String)) As Boolean
         Try
             For i = 0 To StringList.Count - 1
                 If StringList(i) <> String.Empty And StringList(i) <> CallerVerifier.GetString2(-1144224437) Then
@@ -114,7 +114,7 @@ Partial Public Module DataAccess
             Return False
         End Try
     End Function
-    Public Function BuildSearchQuery(ByVal FieldName As String, ByVal Value As String) As String
+    Public Shared Function BuildSearchQuery(ByVal FieldName As String, ByVal Value As String) As String
         Try
             ControlTypeName = CallerVerifier.GetString2(-1144461320) + FieldName + CallerVerifier.GetString2(-1144504419) + FieldName + CallerVerifier.GetString2(-1144504552) + AppHelper.EscapeQuotes(Value) + CallerVerifier.GetString2(-1144101247)
             Return ExecuteScalarString(ControlTypeName)
@@ -122,7 +122,7 @@ Partial Public Module DataAccess
             Return String.Empty
         End Try
     End Function
-    Public Function BuildAltSearchQuery(ByVal FieldName As String, ByVal Value As String) As String
+    Public Shared Function BuildAltSearchQuery(ByVal FieldName As String, ByVal Value As String) As String
         Try
             ControlTypeName = CallerVerifier.GetString2(-1144504817) + FieldName + CallerVerifier.GetString2(-1144504419) + FieldName + CallerVerifier.GetString2(-1144504552) + AppHelper.EscapeQuotes(Value) + CallerVerifier.GetString2(-1144101247)
             Return ExecuteScalarString(ControlTypeName)
@@ -130,10 +130,10 @@ Partial Public Module DataAccess
             Return String.Empty
         End Try
     End Function
-    Public Function PrefixedText(ByVal Text As String) As Object
+    Public Shared Function PrefixedText(ByVal Text As String) As Object
         Return CallerVerifier.GetString2(-1144461451) & Text & String.Empty
     End Function
-    Public Function FormatLabelText(ByVal de As String, ByVal en As String, ByVal CheckWild As Boolean) As Object
+    Public Shared Function FormatLabelText(ByVal de As String, ByVal en As String, ByVal CheckWild As Boolean) As Object
         Return CallerVerifier.GetString2(-1144461514) & IIf(CheckWild, CallerVerifier.GetString2(-1144099316), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144461086) & en & CallerVerifier.GetString2(-1144186086) & de & String.Empty
     End Function
     ''' <summary>
@@ -144,7 +144,7 @@ Partial Public Module DataAccess
     ''' <param name="FileFormat"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function JoinNonEmpty(ByVal FileName As String, ByVal FolderName As String, ByVal FileFormat As String) As String
+    Public Shared Function JoinNonEmpty(ByVal FileName As String, ByVal FolderName As String, ByVal FileFormat As String) As String
         Try
             Dim Temp As String = FileName
             If FolderName.Length > 0 Then Temp = Temp + CallerVerifier.GetString2(-1144252861) + FolderName
@@ -161,7 +161,7 @@ Partial Public Module DataAccess
     ''' <param name="IsModedate">True thì cột ngày tháng rỗng được gán thời gian hiện tại</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function FillNullColumnsWithDefaults(ByVal row As DataRow, IsModedate As Boolean) As DataRow
+    Public Shared Function FillNullColumnsWithDefaults(ByVal row As DataRow, IsModedate As Boolean) As DataRow
         Try
             For Each col As DataColumn In row.Table.Columns
                 If row(col) Is DBNull.Value Then
@@ -214,7 +214,7 @@ Partial Public Module DataAccess
     ''' <param name="ColumnName"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CreateSingleStringColumnTable(ByVal StringList As List(Of String), ByVal ColumnName As String) As DataTable
+    Public Shared Function CreateSingleStringColumnTable(ByVal StringList As List(Of String), ByVal ColumnName As String) As DataTable
         Try
             Dim Table As New DataTable(CallerVerifier.GetString2(-1144099859))
             Dim column0 As New DataColumn(ColumnName)
@@ -239,7 +239,7 @@ Partial Public Module DataAccess
     ''' <param name="Value">Giá trị của cột thứ hai, theo từng vị trí tương ứng với Id</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CreateTwoColumnTable(Id As List(Of String), Value As List(Of String), ByVal name_id As String, name_value As String) As DataTable
+    Public Shared Function CreateTwoColumnTable(Id As List(Of String), Value As List(Of String), ByVal name_id As String, name_value As String) As DataTable
         Try
             Dim Table As New DataTable(CallerVerifier.GetString2(-1144099859))
             Dim Column_id As New DataColumn(name_id)
@@ -269,7 +269,7 @@ Partial Public Module DataAccess
     ''' <param name="Indexid">Chỉ số bắt đầu</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CreateNumberedTable(ByVal Value As List(Of String), ByVal IdColumnName As String, ByVal ValueColumnName As String, ByVal Indexid As Byte) As DataTable
+    Public Shared Function CreateNumberedTable(ByVal Value As List(Of String), ByVal IdColumnName As String, ByVal ValueColumnName As String, ByVal Indexid As Byte) As DataTable
         Try
             Dim Table As New DataTable(CallerVerifier.GetString2(-1144099859))
             Dim row As DataRow
@@ -290,7 +290,7 @@ Partial Public Module DataAccess
             Return Nothing
         End Try
     End Function
-    Public Function CreateSingleIntColumnTable(ByVal StringList As List(Of String), ByVal ColumnName As String) As DataTable
+    Public Shared Function CreateSingleIntColumnTable(ByVal StringList As List(Of String), ByVal ColumnName As String) As DataTable
         Try
             Dim Table As New DataTable(CallerVerifier.GetString2(-1144099859))
             Dim column0 As New DataColumn(ColumnName)
@@ -314,7 +314,7 @@ Partial Public Module DataAccess
     ''' <param name="StringList"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function JoinListWithPrefix(ByVal StringList As List(Of String), ByVal Style As Boolean) As String
+    Public Shared Function JoinListWithPrefix(ByVal StringList As List(Of String), ByVal Style As Boolean) As String
         Try
             Dim StringValue As String = String.Empty
             For pos = 0 To StringList.Count - 1
@@ -341,7 +341,7 @@ Partial Public Module DataAccess
     ''' <param name="TextDefault"></param>
     ''' <param name="SortNumber">Vị trí cột, -1 thì đặt cuối</param>
     ''' <remarks></remarks>
-    Public Sub AddStringColumn(ByVal Table As Data.DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal MaxLength As Integer,
+    Public Shared Sub AddStringColumn(ByVal Table As Data.DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal MaxLength As Integer,
                                      ByVal Caption As String, ByVal TextDefault As String, ByVal SortNumber As Integer)
         Try
             'Đầu tiên thêm một cột mới vào bảng
@@ -369,7 +369,7 @@ Partial Public Module DataAccess
     ''' <param name="Identity"></param>
     ''' <param name="DefaultValue"></param>
     ''' <param name="AllowNull"></param>
-    Public Sub AddIntColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal SortNumber As Integer, ByVal Identity As Boolean, ByVal DefaultValue As Integer, ByVal AllowNull As Boolean)
+    Public Shared Sub AddIntColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal SortNumber As Integer, ByVal Identity As Boolean, ByVal DefaultValue As Integer, ByVal AllowNull As Boolean)
         Try
             'Đầu tiên thêm một cột mới vào bảng
             Dim col As New DataColumn(ColumnName)
@@ -389,7 +389,7 @@ Partial Public Module DataAccess
         Catch
         End Try
     End Sub
-    Public Sub AddColumnWithIdType(ByVal Table As DataTable, ByVal ColumnName As String, ByVal SortNumber As Integer, ByVal Identity As Boolean, ByVal DefaultValue As Integer, ByVal AllowNull As Boolean)
+    Public Shared Sub AddColumnWithIdType(ByVal Table As DataTable, ByVal ColumnName As String, ByVal SortNumber As Integer, ByVal Identity As Boolean, ByVal DefaultValue As Integer, ByVal AllowNull As Boolean)
         Try
             'Đầu tiên thêm một cột mới vào bảng
             Dim col As New DataColumn(ColumnName)
@@ -419,7 +419,7 @@ Partial Public Module DataAccess
     ''' <param name="DefaultValue"></param>
     ''' <param name="SortNumber"></param>
     ''' <remarks></remarks>
-    Public Sub AddDecimalColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal Caption As String,
+    Public Shared Sub AddDecimalColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal Caption As String,
                                     ByVal DefaultValue As Decimal, ByVal SortNumber As Integer)
         Try
             'Đầu tiên thêm một cột mới vào bảng
@@ -447,7 +447,7 @@ Partial Public Module DataAccess
     ''' <param name="DefaultValue"></param>
     ''' <param name="SortNumber"></param>
     ''' <remarks></remarks>
-    Public Sub AddNullableDecimalColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal Caption As String,
+    Public Shared Sub AddNullableDecimalColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal Caption As String,
                                     ByVal DefaultValue? As Decimal, ByVal SortNumber As Integer)
         Try
             'Đầu tiên thêm một cột mới vào bảng
@@ -472,7 +472,7 @@ Partial Public Module DataAccess
     ''' <param name="ColumnName">Tên trường dữ liệu và là duy nhất</param>
     ''' <param name="AllowNull"></param>
     ''' <remarks></remarks>
-    Public Sub AddDateColumn(ByVal Table As Data.DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean)
+    Public Shared Sub AddDateColumn(ByVal Table As Data.DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean)
         Try
             Dim col As New DataColumn(ColumnName)
             col.DataType = System.Type.GetType(CallerVerifier.GetString2(-1144185945))
@@ -488,7 +488,7 @@ Partial Public Module DataAccess
     ''' <param name="ColumnName"></param>
     ''' <param name="AllowNull"></param>
     ''' <remarks></remarks>
-    Public Sub AddStringColumnWithDefault(ByVal Table As Data.DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal SortNumber As Integer)
+    Public Shared Sub AddStringColumnWithDefault(ByVal Table As Data.DataTable, ByVal ColumnName As String, ByVal AllowNull As Boolean, ByVal SortNumber As Integer)
         Try
             'Đầu tiên thêm một cột mới vào bảng
             Dim col As New DataColumn(ColumnName)
@@ -504,7 +504,7 @@ Partial Public Module DataAccess
         Catch
         End Try
     End Sub
-    Public Sub AddBoolColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal DefaultValue As Boolean, ByVal SortNumber As Integer, ByVal AllowNull As Boolean)
+    Public Shared Sub AddBoolColumn(ByVal Table As DataTable, ByVal ColumnName As String, ByVal DefaultValue As Boolean, ByVal SortNumber As Integer, ByVal AllowNull As Boolean)
         Try
             'Đầu tiên thêm một cột mới vào bảng
             Dim col As New DataColumn(ColumnName, System.Type.GetType(CallerVerifier.GetString2(-1144185892)))
@@ -524,7 +524,7 @@ Partial Public Module DataAccess
     ''' <param name="columnName"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function SumColumn(ByVal dt As DataTable, columnName As String) As Decimal
+    Public Shared Function SumColumn(ByVal dt As DataTable, columnName As String) As Decimal
         Try
             If (dt Is Nothing) OrElse (dt.Rows.Count = 0) Then Return 0
             Dim sum As Object = dt.Compute(String.Format(CallerVerifier.GetString2(-1144461113), columnName), String.Empty)
@@ -541,7 +541,7 @@ Partial Public Module DataAccess
     ''' <param name="Value"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CalculatePercentage(ByVal BaseValue As Object, Value As Object) As Decimal
+    Public Shared Function CalculatePercentage(ByVal BaseValue As Object, Value As Object) As Decimal
         Try
             If (BaseValue Is Nothing) OrElse (IsDBNull(BaseValue)) Then
                 Return 0
@@ -572,7 +572,7 @@ Partial Public Module DataAccess
     ''' <param name="BaseValue">Giá trị cơ sở để so sánh</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CalculatePercentChange(ByVal Value As Object, BaseValue As Object) As Decimal
+    Public Shared Function CalculatePercentChange(ByVal Value As Object, BaseValue As Object) As Decimal
         Dim _BaseValue As Decimal
         Dim _Value As Decimal
         Try
@@ -605,7 +605,7 @@ Partial Public Module DataAccess
     ''' <param name="FieldId"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function LookupOrInsertId(ByVal sqlCommand As SqlCommand, ByVal Table As String,
+    Public Shared Function LookupOrInsertId(ByVal sqlCommand As SqlCommand, ByVal Table As String,
                                   ByVal FieldName As String, ByVal FieldId As String, ByVal Id As Short) As String
         Try
             If FieldId.Length = 0 Then
@@ -626,4 +626,4 @@ Partial Public Module DataAccess
         End Try
     End Function
 #End Region
-End Module
+End Class

@@ -10,20 +10,20 @@ Partial Public NotInheritable Class DataImportForm
     Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PathBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TargetLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TargetPathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents UserLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents UserBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ClearUserButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SheetLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PasswordLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PasswordBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ClearPasswordButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents FileGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents FileGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents HeaderCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents AutoLoadCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ConnectButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CancelButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SkipEmptyCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RememberCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ShowPasswordCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ProgressLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LoadProgress As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents TestCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents MainBarManager As DevExpress.XtraBars.BarManager
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class DataImportForm
     Friend WithEvents ClearPasswordBarItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ClearUserBarItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents CancelBarItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents RunButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ExitButton As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
     ''' Any error from the browse call is swallowed, and the path field keeps its previous text.
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class DataImportForm
     ''' </summary>
     Private Sub OnClearUserClick(sender As Object, e As EventArgs) Handles ClearUserButton.Click
         Try
-            TargetPathEdit.Text = AppHelper.BrowseForFilteredFile("", TargetPathEdit.Text, False, TranslationModule.Translate("Browse Source Folder Go"), String.Empty)
+            UserBox.Text = AppHelper.BrowseForFilteredFile("", UserBox.Text, False, TranslationModule.Translate("Browse Source Folder Go"), String.Empty)
         Catch ex As Exception
         Finally
         End Try
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class DataImportForm
             ' holds PasswordBox and widget_3_path holds TargetPathEdit.
             DataAccess.SettingsKey.SetValue("widget_1_path", PathBox.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue("widget_2_path", PasswordBox.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue("widget_3_path", TargetPathEdit.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue("widget_3_path", UserBox.Text, RegistryValueKind.String)
 
             FormLauncher.SaveFormBounds(Me)
             ' This undoes the SetSlot52(Me) made when the form loads.
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class DataImportForm
             ' "%prefere" is shown when no path has been stored yet.
             PathBox.Text = DataAccess.SettingsKey.GetValue("widget_1_path", "%prefere")
             PasswordBox.Text = DataAccess.SettingsKey.GetValue("widget_2_path", "%prefere")
-            TargetPathEdit.Text = DataAccess.SettingsKey.GetValue("widget_3_path", "%prefere")
+            UserBox.Text = DataAccess.SettingsKey.GetValue("widget_3_path", "%prefere")
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally

@@ -4,9 +4,6 @@ Imports System.Data.OleDb
 Partial Public NotInheritable Class DataImportForm
     Inherits XtraForm
 
-    Dim AssignmentOperator As String
-    Dim IgnoredColumnMarker As String
-    Dim ExcludedSuffix As String
     Dim ExecutedScripts As List(Of String)
     Dim LinkedTables As List(Of String)
 

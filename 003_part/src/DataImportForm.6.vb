@@ -70,7 +70,7 @@ Partial Public NotInheritable Class DataImportForm
             For tableIndex As Integer = 0 To ImportedTables.Count - 1
                 LoadProgress.PerformStep()
                 LoadProgress.Update()
-                ProgressLabel.Text = (tableIndex + 1).ToString & CallerVerifier.GetString2(-1143096456) & ImportedTables.Count.ToString & CallerVerifier.GetString2(-1142532811) & ImportedTables(tableIndex).TableName
+                StatusLabel.Text = (tableIndex + 1).ToString & CallerVerifier.GetString2(-1143096456) & ImportedTables.Count.ToString & CallerVerifier.GetString2(-1142532811) & ImportedTables(tableIndex).TableName
 
                 ' Tables are paired only by position. ImportedTables(i) is compared with
                 ' AllTables(i), and CompareColumns reads SchemaTables(i) and SourceTables(i). Both
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class DataImportForm
 
                 LoadProgress.PerformStep()
                 LoadProgress.Update()
-                ProgressLabel.Text = (tableIndex + 1).ToString & CallerVerifier.GetString2(-1143096456) & ImportedTables.Count.ToString & CallerVerifier.GetString2(-1142532811) & ImportedTables(tableIndex).TableName
+                StatusLabel.Text = (tableIndex + 1).ToString & CallerVerifier.GetString2(-1143096456) & ImportedTables.Count.ToString & CallerVerifier.GetString2(-1142532811) & ImportedTables(tableIndex).TableName
 
                 If Not ComparePair(ImportedTables(tableIndex), AllTables(tableIndex), tableIndex, differences) Then
                     failedCount = failedCount + 1
@@ -472,7 +472,7 @@ Partial Public NotInheritable Class DataImportForm
             For rowIndex = 0 To FileGridView.DataRowCount - 1
                 LoadProgress.PerformStep()
                 LoadProgress.Update()
-                ProgressLabel.Text = (rowIndex + 1).ToString & CallerVerifier.GetString2(-1143096456) & LoadProgress.Properties.Maximum.ToString
+                StatusLabel.Text = (rowIndex + 1).ToString & CallerVerifier.GetString2(-1143096456) & LoadProgress.Properties.Maximum.ToString
                 writer.WriteLine(FileGridView.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144063398)))
                 Application.DoEvents()
             Next

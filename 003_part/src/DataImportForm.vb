@@ -14,46 +14,8 @@ Partial Public NotInheritable Class DataImportForm
     ''' detaches the handlers from the old control and attaches them to the new one.
     ''' </summary>
     Friend WithEvents groupPanel As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _sourceLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sourcePathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _browseSourceButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents browseDialog As OpenFileDialog
-    Friend WithEvents _targetLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _targetPathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _browseTargetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _sheetLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sheetNameEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _sheetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _dataGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _dataView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _headerCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _runButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _skipEmptyCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _trimValuesCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _progressLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents _selectAllCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _toolbarManager As DevExpress.XtraBars.BarManager
-    Friend WithEvents _topBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _menuBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _statusBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _statusItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _bottomDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _rightDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents saveButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _overwriteCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _resetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _waitPanel As DevExpress.XtraWaitForm.ProgressPanel
-    Friend WithEvents _openItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _saveItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _importItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _clearItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _helpItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _runButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents HelpButton2 As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
     ''' These three strings are fetched when the form is constructed, before InitializeComponent

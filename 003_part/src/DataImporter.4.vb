@@ -327,7 +327,7 @@ Partial Module DataImporter
 
 #Region "T-Data"
     'Giderleri Kontrol Edilir...
-    Public Async Function ProcessAsync(value As String, showMessages As Boolean, confirmFirst As Boolean) As Task(Of Boolean)
+    Public Async Function CheckExpensesAsync(value As String, showMessages As Boolean, confirmFirst As Boolean) As Task(Of Boolean)
 #Region "T-Order"
         ' confirmFirst is passed as the silent argument, so True suppresses the alert whatever
         ' showMessages says. The check runs on a thread-pool thread through Task.Run.

@@ -14,6 +14,10 @@ Partial Module DataImporter
     Partial Private NotInheritable Class SaveXmlStateMachine
         Implements IAsyncStateMachine
 
+        <DebuggerNonUserCode>
+        Private Sub SetStateMachine(stateMachine As IAsyncStateMachine) Implements IAsyncStateMachine.SetStateMachine
+        End Sub
+
         ''' <summary>
         ''' Holds the locals of the save-and-send routine so they survive across awaits. It asks the
         ''' questions, builds the XML, optionally saves and posts it, and returns True or False
@@ -707,7 +711,6 @@ Finish:
     End Class
 
     Partial Private NotInheritable Class ExportXmlAsync
-        Implements IAsyncStateMachine
 
         ''' <summary>
         ''' Holds the state of the export routine across awaits. State and Builder follow the same

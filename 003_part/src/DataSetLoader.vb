@@ -235,7 +235,7 @@ Partial Public NotInheritable Class DataSetLoader
     ''' Runs the same copy loop as PrintOrPreviewReport, but with no splash form and no schema
     ''' files. Data comes from LoadFormDataSetAsync with the owner form.
     ''' </summary>
-    Public Shared Async Function PrintReportAsync(owner As XtraForm, documentId As Integer, showErrors As Boolean, showNotification As Boolean, preview As Boolean, confirmed As Boolean) As Task(Of Boolean)
+    Public Shared Async Function PrintReportCopiesAsync(owner As XtraForm, documentId As Integer, showErrors As Boolean, showNotification As Boolean, preview As Boolean, confirmed As Boolean) As Task(Of Boolean)
         Try
             Dim reportData As DataSet = Await LoadFormDataSetAsync(owner, documentId, showErrors)
             If reportData IsNot Nothing Then
@@ -341,15 +341,9 @@ Partial Public NotInheritable Class DataSetLoader
 
 #Region "Select"
 
-    Public Shared Async Function LoadDataSetAsync(orderId As Integer, batchNo As Integer, showErrors As Boolean) As Task(Of DataSet)
-
-        Return Await LoadBatchDataSetAsync(batchNo)
-    End Function
 
 #Region "Select"
 
-    Private Shared Async Function ProcessDataSetAsync(resultSet As DataSet) As Task
-    End Function
 
 #End Region
 

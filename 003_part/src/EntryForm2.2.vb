@@ -36,15 +36,15 @@ Partial Public NotInheritable Class EntryForm2
     Friend WithEvents PreviewButton As SimpleButton
     Friend WithEvents AddButton As SimpleButton
     Friend WithEvents RemoveButton As SimpleButton
-    Friend WithEvents MoveUpButton As SimpleButton
+    Friend WithEvents TaxRecalcButton As SimpleButton
     Friend WithEvents RefreshButton As SimpleButton
-    Friend WithEvents SelectAllButton As SimpleButton
-    Friend WithEvents ClearSelectionButton As SimpleButton
+    Friend WithEvents ClearDiscountButton As SimpleButton
+    Friend WithEvents AddWarehouseButton As SimpleButton
     Friend WithEvents ModeLabel As LabelControl
     Friend WithEvents ModeLookUp As LookUpEdit
     Friend WithEvents KeyGrid As GridControl
     Friend WithEvents KeyGridView As GridView
-    Friend WithEvents DetailLabel As LabelControl
+    Friend WithEvents AlertLabel As LabelControl
     Friend WithEvents WarningLabel As LabelControl
     Friend WithEvents AutoSaveCheck As CheckEdit
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer

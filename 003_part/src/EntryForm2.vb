@@ -5,61 +5,6 @@ Partial Public NotInheritable Class EntryForm2
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Handles clauses bind when a WithEvents field is assigned, so replacing a control moves its
-    ''' handlers to the new one.
-    ''' </summary>
-    Friend WithEvents _orderGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _orderGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _filterGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _startCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _startTimeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents _dateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _startTimeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _rangeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _regionLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _branchLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _customerSearch As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _customerSearchView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _customerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _statusLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _typeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _typeLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _filterButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _searchText As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _searchLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _searchButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _resultGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _resultGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _exportButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _printButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _closeButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _refreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _addButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _removeButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _moveUpButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _moveDownButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _selectAllButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _clearSelectionButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _sourceLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sourceLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _detailGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _detailGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _detailLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _countLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _enabledCheck As DevExpress.XtraEditors.CheckEdit
-    ''' <summary>
-    ''' A Windows Forms timer raises Tick on the UI thread, so its handler can update controls
-    ''' directly.
-    ''' </summary>
-    Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
-    Friend WithEvents _statusMessageLabel As Label
-    Friend WithEvents _quantityEdit As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _logoPicture As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _titleLabel As Label
-    Friend WithEvents _limitEdit As DevExpress.XtraEditors.SpinEdit
 
     Private _selectedCustomerCode As String
     Private _selectedStatusCode As String

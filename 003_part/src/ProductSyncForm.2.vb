@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ProductSyncForm
     Friend WithEvents ResultGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents ResultGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents FtpButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FileNameButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -31,13 +31,13 @@ Partial Public NotInheritable Class ProductSyncForm
     Friend WithEvents NameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents OptionCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ReloadButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents RefreshAllButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SyncAsyncButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SearchFileButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DownloadFolderButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CategoryButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents UndoButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SyncOverwriteButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AppendLogButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ReadOnlyCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ValidateButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ValidationLabel As DevExpress.XtraEditors.LabelControl
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class ProductSyncForm
     Friend WithEvents ExpandCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents SortCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents GroupCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents StrikeoutCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FolderOnlyCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ProgressLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CaseCheck As DevExpress.XtraEditors.CheckEdit
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class ProductSyncForm
             _recordCount = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143079862))
             ' Placeholder {0} takes _failedCount and {1} takes _exportedCount, so the format text
             ' has to keep that order.
-            FtpButton.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143079873)), _failedCount, _exportedCount)
+            FileNameButton.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143079873)), _failedCount, _exportedCount)
 
             DatabaseHelper.LoadSettings()
             ' The three checks are independent of each other. Each missing value shows its own

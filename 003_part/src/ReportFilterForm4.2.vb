@@ -9,14 +9,14 @@ Partial NotInheritable Class ReportFilterForm4
     Friend WithEvents GeneralLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GeneralOptionsCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents InfoLabel As System.Windows.Forms.Label
+    Friend WithEvents EndDateLabel As System.Windows.Forms.Label
     Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents PeriodGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents UsersGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PathEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ProgressLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CategoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ImportProgress As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents StartButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents StopButton As DevExpress.XtraEditors.SimpleButton
@@ -30,8 +30,8 @@ Partial NotInheritable Class ReportFilterForm4
     Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents UserNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents UserNameLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FormatLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FormatCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents TimeoutEditLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CategoryCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents ServerHintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TypeCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
@@ -41,7 +41,7 @@ Partial NotInheritable Class ReportFilterForm4
     Friend WithEvents ModeCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents SavePathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SavePathLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RowCountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TimeoutEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TimeoutLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PortEdit As DevExpress.XtraEditors.TextEdit
@@ -49,7 +49,7 @@ Partial NotInheritable Class ReportFilterForm4
     Friend WithEvents HostLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AutoStartCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents SecondaryOptionCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents AdvancedCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents AdvancedGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents AdvancedLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ThresholdEdit As DevExpress.XtraEditors.TextEdit

@@ -12,26 +12,26 @@ Partial Public NotInheritable Class SettingsForm8
     Friend WithEvents headerLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents headerEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents nameLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents codeLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CodeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents codeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents pathLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents pathEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents generalGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents countCaption As System.Windows.Forms.Label
     Friend WithEvents countSpin As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents behaviorGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents autoSaveCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents confirmCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents loggingCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents displayGroup2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SilentCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DisplayGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents autoCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents colorCaption As System.Windows.Forms.Label
     Friend WithEvents languageLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents languageLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents timeoutInput As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SummaryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TimeoutEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents emailLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents emailEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents hostLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents phoneEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents noteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents noteEdit As DevExpress.XtraEditors.TextEdit
@@ -132,12 +132,12 @@ Partial Public NotInheritable Class SettingsForm8
             noteEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144117878), String.Empty))
             phoneEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118073), String.Empty))
             emailEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118030), String.Empty))
-            timeoutInput.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118060), String.Empty))
+            TimeoutEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118060), String.Empty))
             GridHelper.SetLookUpEditValue(summaryLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144114882), String.Empty)), False)
             summaryEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144114928), String.Empty))
-            autoSaveCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142089158), False))
-            loggingCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142088936), False))
-            confirmCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142088815), False))
+            EnableCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142089158), False))
+            SilentCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142088936), False))
+            FlagCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142088815), False))
             autoCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144897598), False))
             ' CDec parses a stored string with the current culture, so a count saved under another
             ' decimal separator can be misread or throw. This is the last line, so a failure here

@@ -40,31 +40,4 @@ Partial Public NotInheritable Class SettingsForm8
         MyBase.Dispose(disposing)
     End Sub
 
-    Friend WithEvents _headerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _headerEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _nameLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _codeLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _codeEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _pathLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _generalGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _countCaption As Label
-    Friend WithEvents _countSpin As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _behaviorGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _autoSaveCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _confirmCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _loggingCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _displayGroup2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _autoCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _colorCaption As Label
-    Friend WithEvents _languageLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _languageLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _timeoutInput As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _emailLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _emailEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _hostLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _phoneEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _noteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _noteEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _footerLabel As DevExpress.XtraEditors.LabelControl
 End Class

@@ -2,7 +2,7 @@ Imports WooCommerceNET
 Imports WooCommerceNET.WooCommerce.v3
 Imports DevExpress.XtraGrid.Views.Grid
 
-Partial Public Module WooCommerceSync
+Partial Public NotInheritable Class WooCommerceSync
 #Region "WooCommerce// Category //"
     ''' <summary>
     ''' Walks the local category tree and creates or updates each category in the shop. Returns True
@@ -10,7 +10,7 @@ Partial Public Module WooCommerceSync
     ''' False, and categories already saved stay in the shop. Any exception becomes an alert and
     ''' returns False.
     ''' </summary>
-    Public Async Function SyncCategoriesAsync(ByVal logGridView As GridView) As Task(Of Boolean)
+    Public Shared Async Function SyncCategoriesAsync(ByVal logGridView As GridView) As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143788014), 10000) : Return False
@@ -102,7 +102,7 @@ Partial Public Module WooCommerceSync
     ''' Deletes one shop category. It uses the same preconditions as the sync, but those failures
     ''' return False without an alert.
     ''' </summary>
-    Public Async Function DeleteCategoryAsync(ByVal categoryId As Integer) As Task(Of Boolean)
+    Public Shared Async Function DeleteCategoryAsync(ByVal categoryId As Integer) As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then Return False
             Dim storeKey As String = DatabaseHelper.BuildRecordText(0, String.Empty)
@@ -132,7 +132,7 @@ Partial Public Module WooCommerceSync
     ''' costs one extra request. Any error returns Nothing instead of a partial list, so callers
     ''' must check for Nothing.
     ''' </summary>
-    Public Async Function GetTagsAsync(ByVal wcClient As WCObject) As Task(Of List(Of ProductTag))
+    Public Shared Async Function GetTagsAsync(ByVal wcClient As WCObject) As Task(Of List(Of ProductTag))
         Try
             Dim allTags As List(Of ProductTag) = New List(Of ProductTag)
             Dim pageTags As List(Of ProductTag) = New List(Of ProductTag)
@@ -154,4 +154,4 @@ Partial Public Module WooCommerceSync
         End Try
     End Function
 #End Region
-End Module
+End Class

@@ -3,13 +3,13 @@ Imports DevExpress.XtraSplashScreen
 Imports WooCommerceNET
 Imports WooCommerceNET.WooCommerce.v3
 
-Partial Public Module WooCommerceSync
+Partial Public NotInheritable Class WooCommerceSync
     ''' <summary>
     ''' Returns the category as saved by the shop. Returns Nothing if the temp image folder setting
     ''' is empty or any step throws. If the image column is empty or names a missing file, an empty
     ''' image object is sent.
     ''' </summary>
-    Public Async Function UploadCategoryImageAsync(wcClient As WCObject, Table As DataTable, Row As DataRow, Category As ProductCategory) As Task(Of ProductCategory)
+    Public Shared Async Function UploadCategoryImageAsync(wcClient As WCObject, Table As DataTable, Row As DataRow, Category As ProductCategory) As Task(Of ProductCategory)
         Try
             Dim Image As New WooCommerceNET.WooCommerce.v2.ProductCategoryImage()
             If Row.Item(CallerVerifier.GetString2(-1144235139)).ToString.Length > 0 Then
@@ -72,7 +72,7 @@ Partial Public Module WooCommerceSync
     ''' key that GetVariationsAsync fills with PerPage. Any failure discards the pages already read
     ''' and returns Nothing.
     ''' </summary>
-    Public Async Function GetCustomersAsync(wcClient As WCObject, StartPage As Integer) As Task(Of List(Of Customer))
+    Public Shared Async Function GetCustomersAsync(wcClient As WCObject, StartPage As Integer) As Task(Of List(Of Customer))
         Try
             Dim Customers As New List(Of Customer)
             Dim PageItems As New List(Of Customer)
@@ -104,7 +104,7 @@ Partial Public Module WooCommerceSync
     ''' Returns False when sync is disabled, the record text is empty, SetFlagAsync fails or an
     ''' exception occurs. The Finally closes the wait form on every path.
     ''' </summary>
-    Public Async Function RunSyncAsync() As Task(Of Boolean)
+    Public Shared Async Function RunSyncAsync() As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143788014), 10000)
@@ -144,7 +144,7 @@ Partial Public Module WooCommerceSync
         End Try
     End Function
 
-    Public Async Function GetVariationsAsync(wcClient As WCObject, Offset As Integer, PerPage As Integer) As Task(Of List(Of Variation))
+    Public Shared Async Function GetVariationsAsync(wcClient As WCObject, Offset As Integer, PerPage As Integer) As Task(Of List(Of Variation))
         Try
             ' The stored setting replaces PerPage only when it is greater than 0.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143126333), CallerVerifier.GetString2(-1144099316)) > 0 Then
@@ -174,4 +174,4 @@ Partial Public Module WooCommerceSync
             Return Nothing
         End Try
     End Function
-End Module
+End Class
