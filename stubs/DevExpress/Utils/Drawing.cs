@@ -6,7 +6,6 @@ using System.Drawing;
 namespace DevExpress.Utils.Drawing
 {
     public enum ImageLayoutMode { Default, Stretch, ZoomInside, ZoomOutside, StretchHorizontal, StretchVertical, TopLeft, TopCenter, TopRight, MiddleLeft, MiddleCenter, MiddleRight, BottomLeft, BottomCenter, BottomRight, Squeeze }
-    public enum ObjectState { Normal = 0, Hot = 1, Pressed = 2, Disabled = 4, Selected = 8 }
 
     // Wraps a Graphics and keeps the solid brushes it hands out.
     public class GraphicsCache : System.IDisposable
@@ -27,7 +26,6 @@ namespace DevExpress.Utils.Drawing
         public void DrawString(string text, Font font, Brush brush, Rectangle r, StringFormat format) { Graphics.DrawString(text, font, brush, r, format); }
         public void DrawString(string text, Font font, Brush brush, RectangleF r, StringFormat format) { Graphics.DrawString(text, font, brush, r, format); }
         public void DrawImage(Image image, Rectangle r) { if (image != null) Graphics.DrawImage(image, r); }
-        public SizeF CalcTextSize(string text, Font font, StringFormat format, int maxWidth) { return Graphics.MeasureString(text, font, maxWidth, format); }
         public void Dispose() { foreach (var b in brushes.Values) b.Dispose(); brushes.Clear(); }
     }
 }

@@ -37,10 +37,7 @@ namespace DevExpress.Utils
         public ImageCollectionStreamer ImageStream { get; set; }
         public int Count { get { return Images.Count; } }
 
-        public void AddImage(Image image) { Images.Add(image); }
-        public void AddImage(Image image, string name) { Images.Insert(Images.Count, image, name); }
         public void InsertImage(Image image, string name, Type resourceType, int index) { Images.Insert(index, image, name); }
-        public void InsertGalleryImage(string name, string resourceName, Image image, int index) { Images.Insert(index, image, name); }
 
         public static Image GetImageListImage(object images, int index)
         {

@@ -9,8 +9,6 @@ using System.Windows.Forms;
 namespace DevExpress.Utils
 {
     public enum ToolTipIconType { None, Application, Asterisk, Error, Exclamation, Hand, Information, Question, Warning, WindLogo }
-    public enum ToolTipType { Default, Standard, SuperTip, Flyout }
-    public enum ToolTipLocation { Default, BottomLeft, BottomCenter, BottomRight, TopLeft, TopCenter, TopRight, LeftTop, LeftCenter, LeftBottom, RightTop, RightCenter, RightBottom }
 
     public class ToolTipItemImageOptions { public Image Image { get; set; } public Size ImageSize { get; set; } }
 
@@ -24,7 +22,6 @@ namespace DevExpress.Utils
         public string Text { get; set; } = "";
         public int LeftIndent { get; set; }
         public Image Image { get; set; }
-        public bool AllowHtmlText { get; set; }
         public string HotKey { get; set; }
         public Image Icon { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
@@ -39,8 +36,6 @@ namespace DevExpress.Utils
     public class ToolTipItemCollection : List<BaseToolTipItem>
     {
         public ToolTipItem Add(string text) { var i = new ToolTipItem { Text = text }; Add(i); return i; }
-        public ToolTipTitleItem AddTitle(string text) { var i = new ToolTipTitleItem { Text = text }; Add(i); return i; }
-        public ToolTipSeparatorItem AddSeparator() { var i = new ToolTipSeparatorItem(); Add(i); return i; }
     }
 
     public class SuperToolTipSetupArgs
@@ -49,14 +44,12 @@ namespace DevExpress.Utils
         public ToolTipItem Contents { get; } = new ToolTipItem();
         public ToolTipTitleItem Footer { get; } = new ToolTipTitleItem();
         public bool ShowFooterSeparator { get; set; }
-        public bool AllowHtmlText { get; set; }
     }
 
     // A tool tip of several items; its text is the items' text, one a line.
     public partial class SuperToolTip
     {
         public ToolTipItemCollection Items { get; } = new ToolTipItemCollection();
-        public bool AllowHtmlText { get; set; }
         public int MaxWidth { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
 
@@ -91,8 +84,6 @@ namespace DevExpress.Utils
         public string Text { get; set; }
         public string Title { get; set; }
         public SuperToolTip SuperTip { get; set; }
-        public ToolTipIconType IconType { get; set; }
-        public ToolTipType ToolTipType { get; set; }
     }
 
     public class ToolTipControllerGetActiveObjectInfoEventArgs : EventArgs
@@ -124,15 +115,8 @@ namespace DevExpress.Utils
         public int AutoPopDelay { get { return tip.AutoPopDelay; } set { tip.AutoPopDelay = value; } }
         public int InitialDelay { get { return tip.InitialDelay; } set { tip.InitialDelay = value; } }
         public int ReshowDelay { get { return tip.ReshowDelay; } set { tip.ReshowDelay = value; } }
-        public bool AllowHtmlText { get; set; }
         public bool Rounded { get; set; }
-        public bool ShowBeak { get; set; }
-        public bool KeepWhileHovered { get; set; }
-        public ToolTipType ToolTipType { get; set; }
-        public ToolTipIconType IconType { get; set; }
-        public ToolTipLocation ToolTipLocation { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceTitle { get; } = new AppearanceObject();
 
         public void SetToolTip(Control control, string text)
         {
@@ -154,15 +138,8 @@ namespace DevExpress.Utils
         }
         public void ShowHint(ToolTipControlInfo info) { if (info != null) ShowHint(info.SuperTip != null ? info.SuperTip.GetText() : info.Text); }
         public void ShowHint(string text, string title) { ShowHint(string.IsNullOrEmpty(title) ? text : title + Environment.NewLine + text); }
-        public void HideHint() { var owner = Form.ActiveForm; if (owner != null) tip.Hide(owner); }
 
         // Asks the handlers what the control under the mouse shows; used by the controls that have no fixed tip.
-        public ToolTipControlInfo RequestInfo(Control control, Point position)
-        {
-            var e = new ToolTipControllerGetActiveObjectInfoEventArgs(control, null, null, position);
-            GetActiveObjectInfo?.Invoke(this, e);
-            return e.Info;
-        }
 
         protected override void Dispose(bool disposing) { if (disposing) tip.Dispose(); base.Dispose(disposing); }
     }

@@ -47,8 +47,6 @@ namespace DevExpress.XtraEditors
         public BorderStyles ButtonStyle { get { return BorderStyle; } set { BorderStyle = value; } }
         public DialogResult DialogResult { get; set; }
         public bool AllowFocus { get; set; } = true;
-        public bool AutoWidthInLayoutControl { get; set; }
-        public bool AllowHtmlDraw { get; set; }
         protected virtual bool ShowsPressed { get { return pressed; } }
 
         public void NotifyDefault(bool value) { isDefault = value; Invalidate(); }
@@ -126,13 +124,7 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class SimpleButton : BaseButton
-    {
-        public DefaultBoolean AllowGlyphSkinning { get; set; }
-        public ButtonPaintStyle PaintStyle { get; set; }
-    }
-
-    public enum ButtonPaintStyle { Default, Light }
+    public class SimpleButton : BaseButton { }
 
     // A button that stays down while Checked.
     public class CheckButton : SimpleButton
@@ -161,7 +153,6 @@ namespace DevExpress.XtraEditors
     public class DropDownButton : SimpleButton
     {
         public object DropDownControl { get; set; }
-        public bool DropDownArrowStyle { get; set; }
         public object MenuManager { get; set; }
         public event EventHandler ShowDropDownControl;
 
@@ -192,8 +183,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool AllowGrayed { get; set; }
         public bool AutoWidth { get; set; }
         public CheckStyles CheckStyle { get; set; }
-        public HorzAlignment GlyphAlignment { get; set; }
-        public HorzAlignment GlyphVAlignment { get; set; }
         public int RadioGroupIndex { get; set; } = -1;
         public CheckBoxOptions CheckBoxOptions { get; } = new CheckBoxOptions();
         public CheckEditImageOptions ImageOptions { get; } = new CheckEditImageOptions();
@@ -227,12 +216,8 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemRadioGroup() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
         public RadioGroupItemCollection Items { get; } = new RadioGroupItemCollection();
         public int Columns { get; set; }
-        public bool EnableFocusRect { get; set; }
-        public ItemsLayoutMode ItemsLayout { get; set; }
         public override string GetDisplayText(object editValue) { int i = Items.GetItemIndexByValue(editValue); return i < 0 ? "" : Items[i].Description; }
     }
-
-    public enum ItemsLayoutMode { Default, Column, Flow }
 }
 
 namespace DevExpress.XtraEditors
@@ -381,9 +366,6 @@ namespace DevExpress.XtraEditors
     // Message boxes: the WinForms MessageBox, returning the button pressed.
     public static class XtraMessageBox
     {
-        public static bool AllowCustomLookAndFeel { get; set; }
-        public static DefaultBoolean AllowHtmlText { get; set; }
-        public static DefaultBoolean SmartTextWrap { get; set; }
 
         public static DialogResult Show(string text) { return MessageBox.Show(text ?? ""); }
         public static DialogResult Show(string text, string caption) { return MessageBox.Show(text ?? "", caption ?? ""); }

@@ -21,7 +21,6 @@ namespace DevExpress.XtraEditors
         public LabelAutoSizeMode AutoSizeMode { get { return autoSizeMode; } set { autoSizeMode = value; FitSize(); } }
         public bool AllowHtmlString { get; set; }
         public bool UseMnemonic { get; set; } = true;
-        public bool LineVisible { get; set; }
 
         protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); FitSize(); }
         protected override void OnFontChanged(EventArgs e) { base.OnFontChanged(e); FitSize(); }
@@ -71,7 +70,6 @@ namespace DevExpress.XtraEditors
         public PanelControl() { SetStyle(ControlStyles.ContainerControl, true); BorderStyle = BorderStyles.Default; }
         protected override Size DefaultSize { get { return new Size(200, 100); } }
         public Image ContentImage { get; set; }
-        public ContentAlignment ContentImageAlignment { get; set; } = ContentAlignment.MiddleCenter;
         public bool AutoScroll { get; set; }
 
         protected virtual int BorderWidth { get { return BorderStyle == BorderStyles.NoBorder ? 0 : 1; } }
@@ -109,7 +107,6 @@ namespace DevExpress.XtraEditors
         public GroupCaptionImageOptions CaptionImageOptions { get; } = new GroupCaptionImageOptions();
         public Image CaptionImage { get { return CaptionImageOptions.Image; } set { CaptionImageOptions.Image = value; Invalidate(); } }
         public bool ShowCaption { get { return showCaption; } set { showCaption = value; PerformLayout(); Invalidate(); } }
-        public Locations CaptionLocation { get; set; }
         public override string Text { get { return base.Text; } set { base.Text = value; Invalidate(); } }
 
         Font CaptionFont { get { return AppearanceCaption.Options.UseFont ? AppearanceCaption.Font : Font; } }
@@ -161,9 +158,6 @@ namespace DevExpress.XtraEditors
         public SplitGroupPanel Panel2 { get; }
         public bool Horizontal { get { return split.Orientation == Orientation.Vertical; } set { split.Orientation = value ? Orientation.Vertical : Orientation.Horizontal; } }
         public bool IsSplitterFixed { get { return split.IsSplitterFixed; } set { split.IsSplitterFixed = value; } }
-        public bool ShowSplitGlyph { get; set; }
-        public bool Collapsed { get { return split.Panel1Collapsed || split.Panel2Collapsed; } set { SetCollapsed(value); } }
-        public SplitCollapsePanel CollapsePanel { get; set; }
 
         // The size of the fixed panel (Panel2 counts from the far side).
         public int SplitterPosition
@@ -190,21 +184,12 @@ namespace DevExpress.XtraEditors
             set { visibility = value; split.Panel1Collapsed = value == SplitPanelVisibility.Panel2; split.Panel2Collapsed = value == SplitPanelVisibility.Panel1; }
         }
 
-        void SetCollapsed(bool value)
-        {
-            bool first = CollapsePanel == SplitCollapsePanel.Panel1;
-            split.Panel1Collapsed = value && first;
-            split.Panel2Collapsed = value && !first;
-        }
-
         protected override void OnLayout(LayoutEventArgs e)
         {
             base.OnLayout(e);
             if (pendingPosition >= 0 && Length > pendingPosition) { int p = pendingPosition; pendingPosition = -1; SplitterPosition = p; }
         }
     }
-
-    public enum SplitCollapsePanel { None, Panel1, Panel2 }
 
     public class SeparatorControl : BaseControl
     {
@@ -217,11 +202,6 @@ namespace DevExpress.XtraEditors
                 if (LineOrientation == Orientation.Horizontal) e.Graphics.DrawLine(p, 0, Height / 2, Width, Height / 2);
                 else e.Graphics.DrawLine(p, Width / 2, 0, Width / 2, Height);
         }
-    }
-
-    public class XtraScrollableControl : XtraUserControl
-    {
-        public XtraScrollableControl() { AutoScroll = true; }
     }
 }
 

@@ -27,7 +27,6 @@ namespace DevExpress.XtraEditors.Controls
     public enum BestFitMode { None, BestFit, BestFitResizePopup }
     public enum ExceptionMode { Default, DisplayError, ThrowException, NoAction, Ignore }
     public enum EditValueChangedFiringMode { Default, Buffered }
-    public enum PopupCloseMode { Normal, Cancel, Immediate, CloseUpKey, ButtonClick }
     public enum CameraMenuItemVisibility { Auto, Always, Never }
     public enum SearchMode { Default, AutoComplete, AutoFilter, OnlyInPopup, AutoSearch }
 
@@ -41,7 +40,6 @@ namespace DevExpress.XtraEditors.Controls
         public string Caption { get; set; } = "";
         public bool Visible { get; set; } = true;
         public bool Enabled { get; set; } = true;
-        public bool IsLeft { get; set; }
         public int Width { get; set; } = -1;
         public object Tag { get; set; }
         public string ToolTip { get; set; }
@@ -62,13 +60,6 @@ namespace DevExpress.XtraEditors.Controls
         public void Changed() { for (int i = 0; i < Count; i++) this[i].Index = i; CollectionChanged?.Invoke(this, EventArgs.Empty); }
     }
 
-    public class ButtonPressedEventArgs : EventArgs
-    {
-        public ButtonPressedEventArgs(EditorButton button) { Button = button; }
-        public EditorButton Button { get; }
-    }
-    public delegate void ButtonPressedEventHandler(object sender, ButtonPressedEventArgs e);
-
     public class ChangingEventArgs : CancelEventArgs
     {
         public ChangingEventArgs(object oldValue, object newValue) { OldValue = oldValue; NewValue = newValue; }
@@ -79,20 +70,11 @@ namespace DevExpress.XtraEditors.Controls
 
     public class CloseUpEventArgs : EventArgs
     {
-        public CloseUpEventArgs(object value, bool acceptValue, PopupCloseMode closeMode) { Value = value; AcceptValue = acceptValue; CloseMode = closeMode; }
-        public CloseUpEventArgs(object value) : this(value, true, PopupCloseMode.Normal) { }
+        public CloseUpEventArgs(object value, bool acceptValue) { Value = value; AcceptValue = acceptValue; }
         public object Value { get; set; }
         public bool AcceptValue { get; set; }
-        public PopupCloseMode CloseMode { get; }
     }
     public delegate void CloseUpEventHandler(object sender, CloseUpEventArgs e);
-
-    public class ClosedEventArgs : EventArgs
-    {
-        public ClosedEventArgs(PopupCloseMode closeMode) { CloseMode = closeMode; }
-        public PopupCloseMode CloseMode { get; }
-    }
-    public delegate void ClosedEventHandler(object sender, ClosedEventArgs e);
 
     // Raised by a grid when an editor's value is validated; handlers set Valid and ErrorText.
     public class BaseContainerValidateEditorEventArgs : EventArgs
@@ -102,7 +84,6 @@ namespace DevExpress.XtraEditors.Controls
         public bool Valid { get; set; } = true;
         public string ErrorText { get; set; }
     }
-    public delegate void BaseContainerValidateEditorEventHandler(object sender, BaseContainerValidateEditorEventArgs e);
 
     public class ExceptionEventArgs : EventArgs
     {
@@ -110,8 +91,6 @@ namespace DevExpress.XtraEditors.Controls
         public string ErrorText { get; set; }
         public Exception Exception { get; }
         public ExceptionMode ExceptionMode { get; set; }
-        public string WindowCaption { get; set; }
-        public string WindowText { get; set; }
     }
 
     public class InvalidValueExceptionEventArgs : ExceptionEventArgs
@@ -119,7 +98,6 @@ namespace DevExpress.XtraEditors.Controls
         public InvalidValueExceptionEventArgs(string errorText, Exception exception, object value) : base(errorText, exception) { Value = value; }
         public object Value { get; }
     }
-    public delegate void InvalidValueExceptionEventHandler(object sender, InvalidValueExceptionEventArgs e);
 
     // Items of combo boxes, radio groups and checked lists.
     public class ComboBoxItemCollection : List<object>
@@ -215,39 +193,11 @@ namespace DevExpress.XtraEditors.Controls
         public new IEnumerator<CheckedListBoxItem> GetEnumerator() { foreach (CheckedListBoxItem i in Store) yield return i; }
     }
 
-    public class ImageComboBoxItem
-    {
-        public ImageComboBoxItem() { }
-        public ImageComboBoxItem(object value) { Value = value; Description = Convert.ToString(value); }
-        public ImageComboBoxItem(string description, object value) { Description = description; Value = value; }
-        public ImageComboBoxItem(string description, object value, int imageIndex) : this(description, value) { ImageIndex = imageIndex; }
-        public ImageComboBoxItem(string description, int imageIndex) : this(description, (object)description, imageIndex) { }
-        public object Value { get; set; }
-        public string Description { get; set; }
-        public int ImageIndex { get; set; } = -1;
-        public override string ToString() { return Description; }
-    }
-
-    public class ImageComboBoxItemCollection : List<ImageComboBoxItem>
-    {
-        public event EventHandler CollectionChanged;
-        public new void Add(ImageComboBoxItem item) { base.Add(item); CollectionChanged?.Invoke(this, EventArgs.Empty); }
-        public void AddRange(ImageComboBoxItem[] items) { base.AddRange(items); CollectionChanged?.Invoke(this, EventArgs.Empty); }
-        public new void Clear() { base.Clear(); CollectionChanged?.Invoke(this, EventArgs.Empty); }
-        public ImageComboBoxItem GetItem(object value) { return Find(i => Equals(i.Value, value)); }
-    }
-
     // A column of a lookup's popup.
     public class LookUpColumnInfo
     {
-        public LookUpColumnInfo() { }
         public LookUpColumnInfo(string fieldName) { FieldName = fieldName; Caption = fieldName; }
-        public LookUpColumnInfo(string fieldName, string caption) : this(fieldName) { Caption = caption; }
-        public LookUpColumnInfo(string fieldName, string caption, int width) : this(fieldName, caption) { Width = width; }
         public LookUpColumnInfo(string fieldName, int width) : this(fieldName) { Width = width; }
-        public LookUpColumnInfo(string fieldName, int width, string caption) : this(fieldName, caption, width) { }
-        public LookUpColumnInfo(string fieldName, string caption, int width, FormatType formatType, string formatString, bool visible, HorzAlignment alignment)
-            : this(fieldName, caption, width) { FormatType = formatType; FormatString = formatString; Visible = visible; Alignment = alignment; }
         public string FieldName { get; set; }
         public string Caption { get; set; }
         public int Width { get; set; } = 20;
@@ -263,12 +213,4 @@ namespace DevExpress.XtraEditors.Controls
         public LookUpColumnInfo this[string fieldName] { get { return Find(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)); } }
         public int VisibleCount { get { return FindAll(c => c.Visible).Count; } }
     }
-
-    public class ProcessNewValueEventArgs : EventArgs
-    {
-        public ProcessNewValueEventArgs(object displayValue) { DisplayValue = displayValue; }
-        public object DisplayValue { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void ProcessNewValueEventHandler(object sender, ProcessNewValueEventArgs e);
 }

@@ -35,7 +35,6 @@ namespace DevExpress.XtraEditors
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel(null);
         public string HtmlText { get { return Text; } set { Text = value; } }
-        public bool AllowFormSkin { get; set; } = true;
     }
 
     public partial class XtraUserControl : UserControl
@@ -58,7 +57,6 @@ namespace DevExpress.XtraEditors
         public string ToolTip { get { return toolTip; } set { toolTip = value; UpdateToolTip(); } }
         public string ToolTipTitle { get { return toolTipTitle; } set { toolTipTitle = value; UpdateToolTip(); } }
         public ToolTipIconType ToolTipIconType { get; set; }
-        public bool AllowHtmlTextInToolTip { get; set; }
         public ToolTipController ToolTipController { get { return toolTipController; } set { toolTipController = value; UpdateToolTip(); } }
 
         public virtual void BeginInit() { }
@@ -129,7 +127,6 @@ namespace DevExpress.XtraEditors
         public bool IsModified { get; set; }
         public object MenuManager { get; set; }
         public bool EnterMoveNextControl { get; set; }
-        public bool InplaceType { get; set; }
         public string ErrorText { get; set; }
         public ErrorIconAlignment ErrorIconAlignment { get; set; }
         public virtual string EditorTypeName { get { return GetType().Name; } }
@@ -192,7 +189,6 @@ namespace DevExpress.XtraEditors
 
         public virtual void SelectAll() { }
         public virtual void Reset() { EditValue = null; }
-        public void SendKey(Keys key) { }
 
         // A refused text is put back to the value, so leaving the editor is never blocked.
         protected override void OnValidating(CancelEventArgs e)
@@ -272,19 +268,14 @@ namespace DevExpress.XtraEditors.Repository
         public bool ReadOnly { get { return readOnly; } set { readOnly = value; OnPropertiesChanged(); } }
         public string NullText { get { return nullText; } set { nullText = value ?? ""; OnPropertiesChanged(); } }
         public bool AutoHeight { get; set; } = true;
-        public bool AllowFocused { get; set; } = true;
         public bool AllowMouseWheel { get; set; } = true;
         public bool ValidateOnEnterKey { get; set; }
         public DefaultBoolean AllowNullInput { get; set; } = DefaultBoolean.Default;
         public BorderStyles BorderStyle { get; set; }
         public EditValueChangedFiringMode EditValueChangedFiringMode { get; set; }
-        public int EditValueChangedDelay { get; set; }
         public FormatInfo DisplayFormat { get; set; }
         public FormatInfo EditFormat { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceFocused { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceReadOnly { get; } = new AppearanceObject();
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel(null);
 
         public event ChangingEventHandler EditValueChanging;
@@ -304,14 +295,6 @@ namespace DevExpress.XtraEditors.Repository
         public string GetDisplayText(FormatInfo format, object editValue) { return (format ?? DisplayFormat).GetDisplayText(editValue); }
 
         // The editor of this kind that uses this item as its Properties.
-        public virtual BaseEdit CreateEditor()
-        {
-            string name = GetType().Namespace.Replace(".Repository", "") + "." + EditorTypeName;
-            var type = GetType().Assembly.GetType(name) ?? typeof(TextEdit);
-            var edit = (BaseEdit)Activator.CreateInstance(type);
-            edit.SetProperties(this);
-            return edit;
-        }
 
         public virtual void Assign(RepositoryItem item)
         {

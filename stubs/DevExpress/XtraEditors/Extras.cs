@@ -33,26 +33,6 @@ namespace DevExpress.XtraEditors.Repository
 
 namespace DevExpress.XtraEditors
 {
-    public class FontEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemFontEdit(); }
-    }
-
-    public class PopupGalleryEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPopupGalleryEdit(); }
-    }
-
-    public class RichTextEdit : MemoEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemRichTextEdit(); }
-    }
-
-    public class PageNumberEdit : SpinEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPageNumberEdit(); }
-    }
-
     // Draws the code of Text (or BinaryData) in the symbology set, centred in the control.
     public class BarCodeControl : BaseControl
     {

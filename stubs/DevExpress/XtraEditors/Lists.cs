@@ -64,7 +64,6 @@ namespace DevExpress.XtraEditors
         public bool ItemAutoHeight { get { return itemAutoHeight; } set { itemAutoHeight = value; UpdateDrawMode(); } }
         public int ItemHeight { get { return List.ItemHeight; } set { List.ItemHeight = value; } }
         public SelectionMode SelectionMode { get { return List.SelectionMode; } set { List.SelectionMode = value; } }
-        public bool HotTrackItems { get; set; }
         public bool MultiColumn { get { return List.MultiColumn; } set { List.MultiColumn = value; } }
         public SortOrder SortOrder { get { return List.Sorted ? SortOrder.Ascending : SortOrder.None; } set { List.Sorted = value != SortOrder.None; } }
         public object DataSource { get { return List.DataSource; } set { List.DataSource = value is IListSource || value is IList ? value : ListData.GetList(value); } }
@@ -179,9 +178,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         public bool ShowTitle { get; set; }
         public bool PercentView { get; set; } = true;
-        public Color StartColor { get; set; }
-        public Color EndColor { get; set; }
-        public DevExpress.XtraEditors.Controls.ProgressViewStyle ProgressViewStyle { get; set; }
     }
 
     public class RepositoryItemProgressBar : RepositoryItemBaseProgressBar
@@ -190,7 +186,6 @@ namespace DevExpress.XtraEditors.Repository
         public int Minimum { get { return minimum; } set { minimum = value; OnPropertiesChanged(); } }
         public int Maximum { get { return maximum; } set { maximum = value; OnPropertiesChanged(); } }
         public int Step { get; set; } = 10;
-        public ProgressKind ProgressKind { get; set; }
         public override string GetDisplayText(object editValue)
         {
             if (!PercentView || Maximum == Minimum) return Convert.ToString(editValue);
@@ -198,32 +193,14 @@ namespace DevExpress.XtraEditors.Repository
         }
     }
 
-    public enum ProgressKind { Horizontal, Vertical }
-
-    public class RepositoryItemMarqueeProgressBar : RepositoryItemBaseProgressBar
-    {
-        public int MarqueeAnimationSpeed { get; set; } = 100;
-        public bool Stopped { get; set; }
-    }
-
     public class RepositoryItemPictureEdit : RepositoryItem
     {
         PictureSizeMode sizeMode;
         public PictureSizeMode SizeMode { get { return sizeMode; } set { sizeMode = value; OnPropertiesChanged(); } }
         public Image InitialImage { get; set; }
-        public Image ErrorImage { get; set; }
         public DefaultBoolean ShowCameraMenuItem { get; set; }
         public bool ShowMenu { get; set; } = true;
-        public PictureStoreMode PictureStoreMode { get; set; }
-        public ContentAlignment PictureAlignment { get; set; } = ContentAlignment.MiddleCenter;
     }
-
-    public enum PictureStoreMode { Default, Image, ByteArray }
-}
-
-namespace DevExpress.XtraEditors.Controls
-{
-    public enum ProgressViewStyle { Default, Solid, Broken }
 }
 
 namespace DevExpress.XtraEditors
@@ -257,15 +234,6 @@ namespace DevExpress.XtraEditors
             bar.Maximum = Math.Max(p.Minimum, p.Maximum);
             bar.Value = Math.Max(bar.Minimum, Math.Min(bar.Maximum, Position));
         }
-    }
-
-    public class MarqueeProgressBarControl : BaseEdit
-    {
-        readonly ProgressBar bar = new ProgressBar { Dock = DockStyle.Fill, Style = ProgressBarStyle.Marquee };
-        public MarqueeProgressBarControl() { Controls.Add(bar); }
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemMarqueeProgressBar(); }
-        public new RepositoryItemMarqueeProgressBar Properties { get { return (RepositoryItemMarqueeProgressBar)base.Properties; } }
-        protected override void UpdateDisplayText() { if (bar != null) bar.MarqueeAnimationSpeed = Properties.Stopped ? 0 : Properties.MarqueeAnimationSpeed; }
     }
 
     // An image; EditValue takes an Image or the bytes of one.
@@ -308,8 +276,6 @@ namespace DevExpress.XtraEditors
 
 namespace DevExpress.XtraEditors.DXErrorProvider
 {
-    public enum ErrorType { None, Default, Information, Warning, Critical, User1, User2, User3, User4, User5, User6, User7, User8, User9 }
-
     // Error marks beside editors, through a WinForms ErrorProvider.
     public class DXErrorProvider : Component
     {
@@ -321,15 +287,13 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         public string DataMember { get { return provider.DataMember; } set { provider.DataMember = value; } }
         public bool HasErrors { get; private set; }
 
-        public void SetError(Control control, string errorText) { SetError(control, errorText, ErrorType.Default); }
-        public void SetError(Control control, string errorText, ErrorType errorType)
+        public void SetError(Control control, string errorText)
         {
-            provider.SetError(control, errorType == ErrorType.None ? "" : errorText ?? "");
+            provider.SetError(control, errorText ?? "");
             if (!string.IsNullOrEmpty(errorText)) HasErrors = true;
             if (control is BaseEdit edit) edit.ErrorText = errorText;
         }
         public string GetError(Control control) { return provider.GetError(control); }
-        public void ClearErrors() { provider.Clear(); HasErrors = false; }
         protected override void Dispose(bool disposing) { if (disposing) provider.Dispose(); base.Dispose(disposing); }
     }
 }

@@ -1,4 +1,4 @@
-// Stand-in for DevExpress (not served here): the list editors (ComboBoxEdit, ImageComboBoxEdit, LookUpEdit,
+// Stand-in for DevExpress (not served here): the list editors (ComboBoxEdit, LookUpEdit,
 // GridLookUpEdit, SearchLookUpEdit, CheckedComboBoxEdit). A lookup shows DisplayMember and holds ValueMember.
 using System;
 using System.Collections;
@@ -71,25 +71,7 @@ namespace DevExpress.XtraEditors.Repository
         public ComboBoxItemCollection Items { get; } = new ComboBoxItemCollection();
         public int DropDownRows { get; set; } = 7;
         public bool Sorted { get; set; }
-        public bool CaseSensitiveSearch { get; set; }
         public bool AutoComplete { get; set; } = true;
-        public bool UseCtrlScroll { get; set; }
-        public bool HighlightedItemStyle { get; set; }
-    }
-
-    public class RepositoryItemImageComboBox : RepositoryItemComboBox
-    {
-        public RepositoryItemImageComboBox() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
-        public new ImageComboBoxItemCollection Items { get; } = new ImageComboBoxItemCollection();
-        public object SmallImages { get; set; }
-        public object LargeImages { get; set; }
-        public HorzAlignment GlyphAlignment { get; set; }
-
-        public override string GetDisplayText(object editValue)
-        {
-            var item = Items.Find(i => ListData.ValuesEqual(i.Value, editValue));
-            return item != null ? item.Description : base.GetDisplayText(editValue);
-        }
     }
 
     // The data side of a lookup: rows of DataSource, keyed by ValueMember and shown by DisplayMember.
@@ -117,9 +99,6 @@ namespace DevExpress.XtraEditors.Repository
         public BestFitMode BestFitMode { get; set; }
         public int BestFitRowCount { get; set; }
         public SearchMode SearchMode { get; set; }
-        public bool CaseSensitiveSearch { get; set; }
-        public int PopupWidth { get; set; }
-        public bool ThrowExceptionOnInvalidLookUpEditValueType { get; set; }
 
         void OnListChanged(object sender, ListChangedEventArgs e) { OnPropertiesChanged(); }
         protected virtual void OnDataSourceChanged() { }
@@ -138,7 +117,6 @@ namespace DevExpress.XtraEditors.Repository
         public object GetDataSourceRow(int index) { var rows = Rows; return index >= 0 && index < rows.Count ? rows[index] : null; }
         public object GetDataSourceValue(string fieldName, int rowIndex) { return ListData.GetValue(GetDataSourceRow(rowIndex), fieldName); }
         public object GetKeyValue(int rowIndex) { return ListData.GetValue(GetDataSourceRow(rowIndex), valueMember); }
-        public object GetDisplayValueByKeyValue(object keyValue) { return ListData.GetValue(GetDataSourceRowByKeyValue(keyValue), displayMember); }
 
         public object GetDataSourceRowByDisplayValue(object displayValue)
         {
@@ -162,12 +140,10 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemLookUpEdit : RepositoryItemLookUpEditBase
     {
         public LookUpColumnInfoCollection Columns { get; } = new LookUpColumnInfoCollection();
-        public bool ShowHeader { get; set; } = true;
         public bool ShowFooter { get; set; } = true;
         public bool ShowLines { get; set; } = true;
         public HeaderClickMode HeaderClickMode { get; set; }
         public int AutoSearchColumnIndex { get; set; }
-        public string SortColumnIndex { get; set; }
 
         public void PopulateColumns()
         {
@@ -193,8 +169,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemSearchLookUpEdit : RepositoryItemGridLookUpEditBase
     {
-        public bool ShowClearButton { get; set; } = true;
-        public bool ShowAddNewButton { get; set; }
     }
 
     public class RepositoryItemCheckedComboBoxEdit : RepositoryItemPopupBase
@@ -207,8 +181,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool SelectAllItemVisible { get; set; } = true;
         public bool AllowMultiSelect { get; set; }
         public int DropDownRows { get; set; } = 7;
-        public bool IncrementalSearch { get; set; }
-        public Type EditValueType { get; set; }
 
         public object DataSource { get { return dataSource; } set { dataSource = value; ReloadItems(); } }
         public string DisplayMember { get { return displayMember; } set { displayMember = value ?? ""; ReloadItems(); } }
@@ -330,15 +302,6 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class ImageComboBoxEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemImageComboBox(); }
-        public new RepositoryItemImageComboBox Properties { get { return (RepositoryItemImageComboBox)base.Properties; } }
-        protected override IList ItemList { get { return Properties.Items; } }
-        protected override object ItemValue(object item) { return ((ImageComboBoxItem)item).Value; }
-        protected override string ItemText(object item) { return ((ImageComboBoxItem)item).Description; }
-    }
-
     // The lookups: the text shows the DisplayMember of the row whose ValueMember is the value.
     public class LookUpEditBase : PopupBaseEdit
     {
@@ -380,7 +343,7 @@ namespace DevExpress.XtraEditors
         {
             var p = Properties;
             int rows = Math.Min(Math.Max(p.DropDownRows, 7), Math.Max(p.RowCount, 1));
-            list = ListData.CreateListBox(rows, Math.Max(Width, p.PopupWidth), Font);
+            list = ListData.CreateListBox(rows, Width, Font);
             list.Click += (s, e) => ClosePopup(true);
             list.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) ClosePopup(true); else if (e.KeyCode == Keys.Escape) CancelPopup(); };
             FillList("");

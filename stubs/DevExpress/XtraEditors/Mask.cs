@@ -163,6 +163,5 @@ namespace DevExpress.XtraEditors.Mask
 
         public object Get(string name) { return values.TryGetValue(name ?? "", out var v) ? v : null; }
         public T Get<T>(string name) { var v = Get(name); return v is T t ? t : default(T); }
-        public string MaskExpression { get { return mask.EditMask; } set { mask.EditMask = value; } }
     }
 }

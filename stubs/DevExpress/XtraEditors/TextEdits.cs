@@ -25,7 +25,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool BeepOnError { get { return Mask.BeepOnError; } set { Mask.BeepOnError = value; } }
         public string NullValuePrompt { get; set; }
         public bool NullValuePromptShowForEmptyValue { get; set; }
-        public bool HideSelection { get; set; } = true;
 
         public override string GetDisplayText(object editValue)
         {
@@ -41,25 +40,17 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemButtonEdit() { Buttons.CollectionChanged += (s, e) => OnPropertiesChanged(); }
         public EditorButtonCollection Buttons { get; } = new EditorButtonCollection();
         public TextEditStyles TextEditStyle { get { return textEditStyle; } set { textEditStyle = value; OnPropertiesChanged(); } }
-        public event ButtonPressedEventHandler ButtonClick;
-        internal void RaiseButtonClick(object sender, ButtonPressedEventArgs e) { ButtonClick?.Invoke(sender, e); }
     }
 
     public class RepositoryItemPopupBase : RepositoryItemButtonEdit
     {
         public bool PopupSizeable { get; set; }
-        public bool ShowPopupCloseButton { get; set; }
         public bool AllowDropDownWhenReadOnly { get; set; }
-        public bool ImmediatePopup { get; set; }
-        public Size PopupFormSize { get; set; }
-        public Size PopupFormMinSize { get; set; }
         public int PopupFormWidth { get; set; }
         public event CloseUpEventHandler CloseUp;
         public event EventHandler Popup;
-        public event CancelEventHandler QueryPopUp;
         internal void RaiseCloseUp(object sender, CloseUpEventArgs e) { CloseUp?.Invoke(sender, e); }
         internal void RaisePopup(object sender) { Popup?.Invoke(sender, EventArgs.Empty); }
-        internal void RaiseQueryPopUp(object sender, CancelEventArgs e) { QueryPopUp?.Invoke(sender, e); }
     }
 
     public class RepositoryItemMemoEdit : RepositoryItemTextEdit
@@ -68,7 +59,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool WordWrap { get; set; } = true;
         public bool AcceptsReturn { get; set; } = true;
         public bool AcceptsTab { get; set; }
-        public int LinesCount { get; set; }
     }
 
     public class RepositoryItemMemoExEdit : RepositoryItemPopupBase
@@ -84,8 +74,6 @@ namespace DevExpress.XtraEditors.Repository
         public decimal MinValue { get; set; }
         public decimal MaxValue { get; set; }
         public decimal Increment { get; set; } = 1m;
-        public bool IsFloatValue { get; set; } = true;
-        public bool AllowNullInputValue { get; set; }
 
         public decimal Clamp(decimal v)
         {
@@ -104,9 +92,7 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemTimeEdit : RepositoryItemButtonEdit
     {
         public RepositoryItemTimeEdit() { Mask.MaskType = MaskType.DateTime; Mask.EditMask = "T"; }
-        public TimeEditStyle TimeEditStyle { get; set; }
     }
-    public enum TimeEditStyle { SpinButtons, TouchUI }
 
     public class RepositoryItemDateEdit : RepositoryItemPopupBase
     {
@@ -121,34 +107,19 @@ namespace DevExpress.XtraEditors.Repository
         public DateTime MinValue { get; set; } = DateTime.MinValue;
         public DateTime MaxValue { get; set; } = DateTime.MinValue;
         public DateTime NullDate { get; set; } = DateTime.MinValue;
-        public bool ShowClear { get; set; } = true;
-        public bool ShowToday { get; set; } = true;
     }
 
     public class RepositoryItemColorEdit : RepositoryItemPopupBase
     {
         public bool ShowCustomColors { get; set; } = true;
-        public bool ShowSystemColors { get; set; } = true;
-        public bool ShowWebColors { get; set; } = true;
         public bool StoreColorAsInteger { get; set; }
     }
 
     public class RepositoryItemHyperLinkEdit : RepositoryItemButtonEdit
     {
         public string Caption { get; set; }
-        public bool SingleClick { get; set; }
-        public Color LinkColor { get; set; } = Color.Blue;
-        public event OpenLinkEventHandler OpenLink;
-        internal void RaiseOpenLink(object sender, OpenLinkEventArgs e) { OpenLink?.Invoke(sender, e); }
     }
 
-    public class OpenLinkEventArgs : EventArgs
-    {
-        public OpenLinkEventArgs(object editValue) { EditValue = editValue; }
-        public object EditValue { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void OpenLinkEventHandler(object sender, OpenLinkEventArgs e);
 }
 
 namespace DevExpress.XtraEditors
@@ -315,7 +286,6 @@ namespace DevExpress.XtraEditors
     public class ButtonEdit : TextEdit
     {
         readonly FlowLayoutPanel buttonPanel = new FlowLayoutPanel { Dock = DockStyle.Right, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink, WrapContents = false, Margin = Padding.Empty, Padding = Padding.Empty };
-        public event ButtonPressedEventHandler ButtonClick;
 
         public ButtonEdit() { Controls.Add(buttonPanel); BuildButtons(); }
 
@@ -381,14 +351,10 @@ namespace DevExpress.XtraEditors
             if (buttonPanel != null) SizeButtons();
         }
 
-        // Raises ButtonClick and does what the button's kind asks.
+        // Does what the button's kind asks.
         public void PerformClick(EditorButton button)
         {
-            if (button == null || !Enabled) return;
-            var e = new ButtonPressedEventArgs(button);
-            ButtonClick?.Invoke(this, e);
-            Properties.RaiseButtonClick(this, e);
-            OnButtonPressed(button);
+            if (button != null && Enabled) OnButtonPressed(button);
         }
 
         protected virtual void OnButtonPressed(EditorButton button)
@@ -430,9 +396,7 @@ namespace DevExpress.XtraEditors
         bool closing;
 
         public event EventHandler Popup;
-        public event CancelEventHandler QueryPopUp;
         public event CloseUpEventHandler CloseUp;
-        public event ClosedEventHandler Closed;
 
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPopupBase(); }
         public new RepositoryItemPopupBase Properties { get { return (RepositoryItemPopupBase)base.Properties; } }
@@ -449,10 +413,6 @@ namespace DevExpress.XtraEditors
         public virtual void ShowPopup()
         {
             if (IsPopupOpen || !Enabled || (ReadOnly && !Properties.AllowDropDownWhenReadOnly)) return;
-            var q = new CancelEventArgs();
-            QueryPopUp?.Invoke(this, q);
-            Properties.RaiseQueryPopUp(this, q);
-            if (q.Cancel) return;
             var content = CreatePopupControl();
             if (content == null) return;
             if (Properties.PopupFormWidth > 0) content.Width = Properties.PopupFormWidth;
@@ -460,7 +420,7 @@ namespace DevExpress.XtraEditors
             var host = new ToolStripControlHost(content) { Margin = Padding.Empty, Padding = Padding.Empty, AutoSize = false, Size = content.Size };
             dropDown = new ToolStripDropDown { Padding = Padding.Empty, AutoSize = true };
             dropDown.Items.Add(host);
-            dropDown.Closed += (s, e) => { if (!closing) FinishPopup(AcceptOnOutsideClose, PopupCloseMode.Normal); };
+            dropDown.Closed += (s, e) => { if (!closing) FinishPopup(AcceptOnOutsideClose); };
             Popup?.Invoke(this, EventArgs.Empty);
             Properties.RaisePopup(this);
             dropDown.Show(this, new Point(0, Height));
@@ -476,19 +436,18 @@ namespace DevExpress.XtraEditors
             closing = true;
             try { dropDown.Close(); }
             finally { closing = false; }
-            FinishPopup(accept, accept ? PopupCloseMode.Normal : PopupCloseMode.Cancel);
+            FinishPopup(accept);
         }
 
-        void FinishPopup(bool accept, PopupCloseMode mode)
+        void FinishPopup(bool accept)
         {
             var dd = dropDown;
             if (dd == null) return;
             dropDown = null;
-            var e = new CloseUpEventArgs(GetPopupValue(), accept, mode);
+            var e = new CloseUpEventArgs(GetPopupValue(), accept);
             CloseUp?.Invoke(this, e);
             Properties.RaiseCloseUp(this, e);
             if (e.AcceptValue && !ReadOnly) EditValue = e.Value;
-            Closed?.Invoke(this, new ClosedEventArgs(mode));
             dd.Dispose();
             if (CanFocus) Box.Focus();
         }
@@ -714,15 +673,10 @@ namespace DevExpress.XtraEditors
         }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemHyperLinkEdit(); }
         public new RepositoryItemHyperLinkEdit Properties { get { return (RepositoryItemHyperLinkEdit)base.Properties; } }
-        public event OpenLinkEventHandler OpenLink;
-
         public void ShowBrowser()
         {
-            var e = new OpenLinkEventArgs(EditValue);
-            OpenLink?.Invoke(this, e);
-            Properties.RaiseOpenLink(this, e);
-            string link = Convert.ToString(e.EditValue);
-            if (e.Handled || string.IsNullOrEmpty(link)) return;
+            string link = Convert.ToString(EditValue);
+            if (string.IsNullOrEmpty(link)) return;
             try { System.Diagnostics.Process.Start(link); }
             catch (Exception ex) when (ex is Win32Exception || ex is InvalidOperationException || ex is System.IO.FileNotFoundException) { }
         }

@@ -72,13 +72,6 @@ namespace DevExpress.XtraTab
     }
     public delegate void TabPageChangedEventHandler(object sender, TabPageChangedEventArgs e);
 
-    public class TabPageChangingEventArgs : TabPageChangedEventArgs
-    {
-        public TabPageChangingEventArgs(XtraTabPage prevPage, XtraTabPage page) : base(prevPage, page) { }
-        public bool Cancel { get; set; }
-    }
-    public delegate void TabPageChangingEventHandler(object sender, TabPageChangingEventArgs e);
-
     public class XtraTabControl : TabControl, ISupportInitialize
     {
         XtraTabPage lastPage;
@@ -88,9 +81,7 @@ namespace DevExpress.XtraTab
 
         public new XtraTabPageCollection TabPages { get; }
         public event TabPageChangedEventHandler SelectedPageChanged;
-        public event TabPageChangingEventHandler SelectedPageChanging;
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel(null);
-        public DefaultBoolean ShowTabHeader { get; set; }
         public TabHeaderLocation HeaderLocation
         {
             get { return (TabHeaderLocation)Alignment; }
@@ -147,10 +138,7 @@ namespace DevExpress.XtraTab
         {
             base.OnSelecting(e);
             if (e.Cancel || !(e.TabPage is XtraTabPage page)) return;
-            if (!page.PageEnabled) { e.Cancel = true; return; }
-            var args = new TabPageChangingEventArgs(lastPage, page);
-            SelectedPageChanging?.Invoke(this, args);
-            e.Cancel = args.Cancel;
+            if (!page.PageEnabled) e.Cancel = true;
         }
 
         protected override void OnSelectedIndexChanged(EventArgs e)
