@@ -156,13 +156,31 @@ namespace DevExpress.XtraEditors.Repository
         protected override void OnDataSourceChanged() { if (Columns.Count == 0) PopulateColumns(); }
     }
 
-    // Lookups whose drop-down is a grid view; the list shows the DisplayMember column.
+    // Lookups whose drop-down is a grid: View shows the data source's rows in a grid control of its own,
+    // bound as soon as the data source is set, so that the view's columns are there to be set up.
     public class RepositoryItemGridLookUpEditBase : RepositoryItemLookUpEditBase
     {
         DevExpress.XtraGrid.Views.Grid.GridView view;
-        public DevExpress.XtraGrid.Views.Grid.GridView View { get { return view ?? (view = new DevExpress.XtraGrid.Views.Grid.GridView()); } set { view = value; } }
+        DevExpress.XtraGrid.GridControl grid;
+
+        public DevExpress.XtraGrid.Views.Grid.GridView View
+        {
+            get { return view ?? (view = new DevExpress.XtraGrid.Views.Grid.GridView()); }
+            set { view = value; if (grid != null) { grid.MainView = View; grid.DataSource = DataSource; } }
+        }
         public DevExpress.XtraGrid.Views.Grid.GridView PopupView { get { return View; } set { View = value; } }
-        public void PopulateViewColumns() { }
+        public void PopulateViewColumns() { View.PopulateColumns(); }
+
+        internal DevExpress.XtraGrid.GridControl PopupGrid
+        {
+            get
+            {
+                if (grid == null) { grid = new DevExpress.XtraGrid.GridControl(); grid.MainView = View; grid.DataSource = DataSource; }
+                return grid;
+            }
+        }
+
+        protected override void OnDataSourceChanged() { PopupGrid.DataSource = DataSource; }
     }
 
     public class RepositoryItemGridLookUpEdit : RepositoryItemGridLookUpEditBase { }
@@ -404,10 +422,47 @@ namespace DevExpress.XtraEditors
         public new RepositoryItemLookUpEdit Properties { get { return (RepositoryItemLookUpEdit)base.Properties; } }
     }
 
+    // The drop-down is the item's grid; a click or Enter on a row picks its ValueMember.
     public class GridLookUpEditBase : LookUpEditBase
     {
+        DevExpress.XtraGrid.GridControl hooked;
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemGridLookUpEditBase(); }
         public new RepositoryItemGridLookUpEditBase Properties { get { return (RepositoryItemGridLookUpEditBase)base.Properties; } }
+        // The grid belongs to the item and serves the next drop-down too.
+        protected override void ReleasePopupControl(Control content) { Properties.PopupGrid.Parent = null; content.Dispose(); }
+
+        protected override Control CreatePopupControl()
+        {
+            var p = Properties;
+            var grid = p.PopupGrid;
+            grid.Dock = DockStyle.Fill;
+            if (hooked != grid)
+            {
+                hooked = grid;
+                grid.Click += (s, e) => { if (IsPopupOpen) ClosePopup(true); };
+                grid.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) ClosePopup(true); else if (e.KeyCode == Keys.Escape) CancelPopup(); };
+            }
+            var view = p.View;
+            for (int h = 0; h < view.DataRowCount; h++)
+                if (ListData.ValuesEqual(view.GetRowCellValue(h, p.ValueMember), EditValue)) { view.FocusedRowHandle = h; break; }
+            var panel = new Panel { Size = new Size(Math.Max(Width, 400), 260) };
+            panel.Controls.Add(grid);
+            if (ShowsFilter)
+            {
+                var filter = new TextBox { Dock = DockStyle.Top, Text = view.FindFilterText ?? "" };
+                filter.TextChanged += (s, e) => view.ApplyFindFilter(filter.Text);
+                filter.KeyDown += (s, e) => { if (e.KeyCode == Keys.Down) grid.Focus(); else if (e.KeyCode == Keys.Enter) ClosePopup(true); else if (e.KeyCode == Keys.Escape) CancelPopup(); };
+                panel.Controls.Add(filter);
+            }
+            return panel;
+        }
+
+        protected override object GetPopupValue()
+        {
+            var view = Properties.View;
+            int h = view.FocusedRowHandle;
+            return h >= 0 && h < view.DataRowCount ? view.GetRowCellValue(h, Properties.ValueMember) : EditValue;
+        }
     }
 
     public class GridLookUpEdit : GridLookUpEditBase

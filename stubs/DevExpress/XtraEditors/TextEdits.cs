@@ -409,6 +409,8 @@ namespace DevExpress.XtraEditors
         // The value the drop-down holds when it closes.
         protected virtual object GetPopupValue() { return EditValue; }
         protected virtual bool AcceptOnOutsideClose { get { return false; } }
+        // Frees the drop-down's control when the drop-down closes.
+        protected virtual void ReleasePopupControl(Control content) { content.Dispose(); }
 
         public virtual void ShowPopup()
         {
@@ -448,6 +450,9 @@ namespace DevExpress.XtraEditors
             CloseUp?.Invoke(this, e);
             Properties.RaiseCloseUp(this, e);
             if (e.AcceptValue && !ReadOnly) EditValue = e.Value;
+            var host = dd.Items.Count > 0 ? dd.Items[0] as ToolStripControlHost : null;
+            dd.Items.Clear();
+            if (host?.Control != null) ReleasePopupControl(host.Control);
             dd.Dispose();
             if (CanFocus) Box.Focus();
         }
