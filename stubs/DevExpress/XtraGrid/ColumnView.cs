@@ -174,7 +174,7 @@ namespace DevExpress.XtraGrid.Views.Base
             {
                 var p = c.IsUnbound ? null : Field(c.FieldName);
                 DataGridViewColumn shown = p != null && (p.PropertyType == typeof(bool) || p.PropertyType == typeof(bool?))
-                    ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn();
+                    ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn { CellTemplate = new EditorCell() };
                 shown.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
                 shown.DataPropertyName = p != null ? p.Name : null;
                 shown.Tag = c;

@@ -20,7 +20,8 @@ using DevExpress.XtraGrid.Views.Grid;
 
 namespace DevExpress.XtraGrid
 {
-    public partial class GridControl : UserControl, ISupportInitialize
+    // An editor container (a UserControl that holds the repository items of its cells), as the callers cast it.
+    public partial class GridControl : DevExpress.XtraEditors.Container.EditorContainer, ISupportInitialize
     {
         public const int InvalidRowHandle = int.MinValue;
         public const int NewItemRowHandle = int.MinValue + 1;

@@ -227,6 +227,8 @@ namespace DevExpress.XtraGrid
         public string Name { get; set; }
         public GridColumn Column { get; set; }
         public GridColumn ColumnApplyTo { get; set; }
+        // The editors' format condition (value, expression, data bar...) that decides the cells' look.
+        public object Rule { get; set; }
         public bool ApplyToRow { get; set; }
         public bool Enabled { get; set; } = true;
     }
