@@ -192,7 +192,7 @@ namespace DevExpress.XtraReports.UI
         public XRSummary Summary { get; set; } = new XRSummary();
     }
 
-    public class XRPanel : XRControl { }
+    public class XRPanel : XRControl { public PaddingInfo SnapLineMargin { get; set; } }
 
     public class XRLine : XRControl
     {
