@@ -37,7 +37,7 @@ namespace DevExpress.XtraCharts
     public class SeriesLabel { public string TextPattern { get; set; } }
 
     public class Diagram { }
-    public class Axis { public DefaultBoolean Visibility { get; set; } }
+    public class Axis { public DefaultBoolean Visibility { get; set; } = DefaultBoolean.Default; }
     public class XYDiagram : Diagram
     {
         public Axis AxisY { get; } = new Axis();
@@ -54,7 +54,7 @@ namespace DevExpress.XtraCharts
     public class Legend
     {
         public string Name { get; set; }
-        public DefaultBoolean Visibility { get; set; }
+        public DefaultBoolean Visibility { get; set; } = DefaultBoolean.Default;
     }
 
     public class ValueDataMemberCollection : Collection<string>
@@ -87,7 +87,7 @@ namespace DevExpress.XtraCharts
         public ValueDataMemberCollection ValueDataMembers { get; } = new ValueDataMemberCollection();
         public ScaleType ArgumentScaleType { get; set; }
         public ScaleType ValueScaleType { get; set; }
-        public DefaultBoolean LabelsVisibility { get; set; }
+        public DefaultBoolean LabelsVisibility { get; set; } = DefaultBoolean.Default;
         public SeriesLabel Label { get; } = new SeriesLabel();
         public string LegendTextPattern { get; set; }
         public string ToolTipPointPattern { get; set; }
