@@ -88,7 +88,7 @@ namespace DevExpress.XtraReports.UI
         }
 
         readonly XtraReport report;
-        Document doc; Page page;
+        Document doc; Page page, reportFooterOnPage;
         float y, bottomLimit;
         bool pageHasBody, breakPending;
         readonly List<RowContext> pageRows = new List<RowContext>();
@@ -224,6 +224,7 @@ namespace DevExpress.XtraReports.UI
             }
             whole.Kind = BandKind.ReportFooter; whole.Index = rows.Count - 1;
             PrintBand(Band<ReportFooterBand>(rb), whole);
+            if (rb == report) reportFooterOnPage = page;
         }
 
         float K(XRControl c) => 72f / (c.Dpi > 0 ? c.Dpi : report.Dpi);
@@ -256,7 +257,9 @@ namespace DevExpress.XtraReports.UI
         void FinishPage(RowContext ctx)
         {
             var footer = Band<PageFooterBand>(report);
-            if (footer != null && footer.Visible) Place(Layout(footer, Kind(ctx, BandKind.PageFooter), float.MaxValue).bricks, doc.PageSize.Height - doc.MarginBottom - footer.HeightF * K(footer));
+            bool skip = (footer?.PrintOn == PrintOnPages.NotWithReportFooter || footer?.PrintOn == PrintOnPages.NotWithReportHeaderAndReportFooter) && reportFooterOnPage == page
+                || (footer?.PrintOn == PrintOnPages.NotWithReportHeader || footer?.PrintOn == PrintOnPages.NotWithReportHeaderAndReportFooter) && doc.Pages.Count == 1 && Band<ReportHeaderBand>(report) != null;
+            if (footer != null && footer.Visible && !skip) Place(Layout(footer, Kind(ctx, BandKind.PageFooter), float.MaxValue).bricks, doc.PageSize.Height - doc.MarginBottom - footer.HeightF * K(footer));
             var bottom = Band<BottomMarginBand>(report);
             if (bottom != null) Place(Layout(bottom, Kind(ctx, BandKind.BottomMargin), doc.MarginBottom).bricks, doc.PageSize.Height - doc.MarginBottom);
         }
