@@ -1013,4 +1013,362 @@ Friend Module ImageResources
         Return CType(obj, System.Drawing.Bitmap)
     End Function
     
+
+    ' The images the forms ask for under these names; each is looked up under its own name.
+
+    Friend Function _120() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("_120", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function aave() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("aave", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function aavo() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("aavo", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function aawg() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("aawg", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function aaxk() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("aaxk", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function AddressBook_16x16() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("AddressBook_16x16", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ButtonImage07() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ButtonImage07", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ClearFilter() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ClearFilter", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function CompanyImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("CompanyImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function DeactivateImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("DeactivateImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function done_all_32x32() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("done_all_32x32", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function EntypeEmail_32() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("EntypeEmail_32", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ExportImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ExportImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ExtraBitmap1() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ExtraBitmap1", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ExtraBitmap2() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ExtraBitmap2", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ExtraBitmap3() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ExtraBitmap3", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ExtraBitmap4() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ExtraBitmap4", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ExtraBitmap5() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ExtraBitmap5", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetAboutBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetAboutBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetAddBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetAddBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetBrowseBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetBrowseBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetClearAllBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetClearAllBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetCopyBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetCopyBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDefaultBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDefaultBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDeleteBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDeleteBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage01() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage01", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage02() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage02", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage03() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage03", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage04() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage04", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage05() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage05", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage06() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage06", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage07() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage07", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage08() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage08", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage09() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage09", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage10() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage10", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage11() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage11", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage12() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage12", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage13() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage13", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage14() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage14", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDenominationImage15() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDenominationImage15", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetDocumentTabBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetDocumentTabBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetEmailBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetEmailBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetExcelBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetExcelBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetExportBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetExportBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetFolderBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetFolderBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetFormImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetFormImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetInfoBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetInfoBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetInvisibleBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetInvisibleBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetItemBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetItemBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetLeftLogoBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetLeftLogoBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetLogoBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetLogoBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetLogoBitmap3() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetLogoBitmap3", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetLogoBitmap4() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetLogoBitmap4", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetMapsBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetMapsBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetMemoBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetMemoBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetNewPanelImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetNewPanelImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetOkBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetOkBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetOpenBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetOpenBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetOpenEditBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetOpenEditBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetPartialItemsBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetPartialItemsBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetPreviousBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetPreviousBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetProviderLogo() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetProviderLogo", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetResetImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetResetImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetReverseArrowBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetReverseArrowBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetRunButtonImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetRunButtonImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetSelectAllBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetSelectAllBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetSettingsImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetSettingsImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetShopBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetShopBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetSpinBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetSpinBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetSupportQrCode() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetSupportQrCode", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetTabBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetTabBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetUncheckBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetUncheckBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetUnlockBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetUnlockBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetViewBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetViewBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetViewImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetViewImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function GetWarningBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("GetWarningBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function HeaderBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("HeaderBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function HelpBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("HelpBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ImportBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ImportBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function InfoImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("InfoImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function LoadBitmapOpen() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("LoadBitmapOpen", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function LoadOpenSplitBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("LoadOpenSplitBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function LoadRefreshBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("LoadRefreshBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ManageCostImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ManageCostImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function NewTable_16x16() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("NewTable_16x16", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function SaveGlyph() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("SaveGlyph", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function SearchImage() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("SearchImage", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function TabPageImage02() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("TabPageImage02", _resourceCulture), System.Drawing.Bitmap)
+    End Function
+
+    Friend Function ToolsBitmap() As System.Drawing.Bitmap
+        Return CType(GetResourceManager().GetObject("ToolsBitmap", _resourceCulture), System.Drawing.Bitmap)
+    End Function
 End Module

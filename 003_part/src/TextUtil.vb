@@ -93,4 +93,49 @@ Public NotInheritable Class TextUtil
         End Try
     End Function
 
+    ' The names the callers use for the members above.
+    Public Shared Function PadField(ByVal text As String, ByVal length As Integer, ByVal padRight As Boolean) As String
+        Return FitToLength(text, length, padRight)
+    End Function
+
+    Public Shared Function FitToWidth(ByVal text As String, ByVal length As Integer, ByVal padRight As Boolean) As String
+        Return FitToLength(text, length, padRight)
+    End Function
+
+    Public Shared Function Truncate(ByVal text As String, ByVal length As Integer, ByVal padRight As Boolean) As String
+        Return FitToLength(text, length, padRight)
+    End Function
+
+    Public Shared Function CountOccurrences(ByVal text As String, ByVal separator As String) As Integer
+        Return CountInnerParts(text, separator)
+    End Function
+
+    Public Shared Function bvee(ByVal text As String, ByVal separator As String) As Integer
+        Return CountInnerParts(text, separator)
+    End Function
+
+    Public Shared Function bvee(ByVal values As String()) As Boolean
+        Return AreAllEmpty(values)
+    End Function
+
+    Public Shared Function AreAllBlank(ByVal values As String()) As Boolean
+        Return AreAllEmpty(values)
+    End Function
+
+    Public Shared Function IsEmpty(ByVal values As String()) As Boolean
+        Return AreAllEmpty(values)
+    End Function
+
+    Public Shared Function JoinList(ByVal values As List(Of String), ByVal separator As String) As String
+        Return JoinStrings(values, separator)
+    End Function
+
+    Public Shared Function CleanFieldName(ByVal text As String) As String
+        Return RemoveMarkers(text)
+    End Function
+
+    Public Shared Function NormalizeFieldName(ByVal text As String) As String
+        Return RemoveMarkers(text)
+    End Function
+
 End Class
