@@ -384,8 +384,8 @@ Partial Module PaymentGateway2
                     Result4.Result = False
                     Return Result4
                 Else
-                    Dim SaleResponse As PaymentResponse = Nothing
-                    SaleResponse = JsonConvert.DeserializeObject(Of PaymentResponse)(Origin, JsonSettings)
+                    Dim SaleResponse As InvoiceModels.PaymentResponse = Nothing
+                    SaleResponse = JsonConvert.DeserializeObject(Of InvoiceModels.PaymentResponse)(Origin, JsonSettings)
                     ' Status 2 is the provider's error result. Its message is returned together
                     ' with the raw response.
                     If SaleResponse.status = 2 Then

@@ -21,6 +21,7 @@ Public NotInheritable Class ProcessingState
     Public Shared PrimaryRecord As InvoiceRecord
     Public Shared SecondaryRecord As InvoiceRecord
     Public Shared ActiveRecord As InvoiceRecord
+    Public Shared Current As InvoiceRecord
 
     Public Shared IsEnabled As Boolean = True
 
@@ -2032,6 +2033,18 @@ Public NotInheritable Class ProcessingState
         Public Totals As ArrayList
         Public Notes As ArrayList
 
+        ' The lists the schema comparison and the column setup read and fill.
+        Public Captions As ArrayList
+        Public Defaults As ArrayList
+        Public Sizes As ArrayList
+        Public Precisions As ArrayList
+        Public Scales As ArrayList
+        Public Columns As ArrayList
+        Public ColumnNames As ArrayList
+        Public MaxLengths As ArrayList
+        Public ColumnTypes As ArrayList
+        Public ColumnSizes As ArrayList
+        Public ColumnFlags As ArrayList
     End Structure
 
     ''' <summary>
@@ -2288,6 +2301,14 @@ Public NotInheritable Class ProcessingState
         Public WhereValue5 As Integer
         Public WhereValue6 As Integer
 
+        Public ItemsBalance As Decimal
+        Public ItemsPrice As Decimal
+        Public ItemsQty As Decimal
+        Public ItemsGroupId As Integer
+        Public ItemsOtherId As Integer
+        Public NotSelected As Boolean
+        Public PriceText As String
+        Public Quantity As Integer
     End Structure
 
     Public Structure LineItem
@@ -2296,6 +2317,7 @@ Public NotInheritable Class ProcessingState
         Public Quantity As Integer
         Public Description As String
         Public Code As String
+        Public Remark As String
     End Structure
 
     Public Structure ColumnLists
@@ -2309,6 +2331,11 @@ Public NotInheritable Class ProcessingState
         Public Filters As ArrayList
 
 
+        ' The lists the report and record forms read and fill.
+        Public ColumnNames As ArrayList
+        Public KeyColumns As ArrayList
+        Public PrimaryKeys As ArrayList
+        Public Columns As ArrayList
     End Structure
 
     Public Structure DocumentLayout
@@ -2331,6 +2358,33 @@ Public NotInheritable Class ProcessingState
         Public Lines As List(Of LineItem)
         Public Template As String
 
+        ' The fields the document forms read and write on this layout.
+        Public SelectedId1 As Integer
+        Public SelectedText1 As String
+        Public SelectedId2 As Integer
+        Public SelectedText2 As String
+        Public SelectedId3 As Integer
+        Public SelectedText3 As String
+        Public SelectedId As Integer
+        Public SelectedName As String
+        Public BranchId As Integer
+        Public BranchName As String
+        Public DepartmentId As Integer
+        Public DepartmentName As String
+        Public SectionId As Integer
+        Public SectionName As String
+        Public SavedId As Integer
+        Public EntryDate As DateTime
+        Public EntryTime As String
+        Public DocumentPrefix As String
+        Public DocumentNumber As Integer
+        Public Notes As String
+        Public bandbl_KhachHangID As Integer
+        Public bandbl_KhachHang As String
+        Public bandbl_ContainerID As Integer
+        Public bandbl_Container As String
+        Public bandbl_KhoHangID As Integer
+        Public bandbl_KhoHang As String
     End Structure
 
 End Class

@@ -60,7 +60,7 @@ Public Class RecordListForm19
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The registry slot is cleared so that other forms stop reaching this closed instance.
         ' Form_Load registers it again.
-        ServiceRegistry.SetRecordListForm19(Nothing)
+        ServiceRegistry.SetSlot59(Nothing)
         Call FormLauncher.SaveFormBounds(Me)
         ' The lookup that opened this list is refreshed so entries added here appear in it.
         If _lookUpEdit IsNot Nothing Then GridHelper.RefreshLookUpValue(_lookUpEdit)
@@ -152,7 +152,7 @@ Public Class RecordListForm19
     End Sub
     Private Sub Form_Load1(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ServiceRegistry.SetRecordListForm19(Me)
+            ServiceRegistry.SetSlot59(Me)
             Call FormLauncher.RestoreFormBounds(Me, 790, 550)
             If ServiceRegistry.GetSlot58() IsNot Nothing Then
                 ' The form is placed beside the parent form at the same top, which overrides the

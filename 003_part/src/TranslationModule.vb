@@ -26,6 +26,11 @@ Module TranslationModule
     Public LanguageTable As DataTable
     Public LanguageName As String = ""
 
+    ' -1 means no button is chosen yet.
+    Public selectID As Integer = -1
+    Public vtoraZiskanaPonudaNow As String = String.Empty
+    Public statPOCES_PAGE_NAME As String = String.Empty
+
     Public TranslatableControlTypes As New List(Of String)
     Public TranslatableReportControlTypes As New List(Of String)
 

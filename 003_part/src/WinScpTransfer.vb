@@ -35,6 +35,11 @@ Public NotInheritable Class WinScpTransfer
         Public ExtensionList As String = String.Empty
         Public ExtensionItems As List(Of String)
         Public LastMessage As String = String.Empty
+        Public ModelName As String = String.Empty
+        Public AccessMode As Integer = 0
+        Public ShowMode As Integer = 0
+        Public UserRole As Integer = 0
+        Public TransferMode As Integer = 0
     End Class
     Public Shared Function BuildSessionOptions(myObject As ConnectionSettings) As WinSCP.SessionOptions
         Try
