@@ -371,7 +371,7 @@ Partial Public NotInheritable Class DataBrowserForm
     End Sub
 
     Private Sub ResetFimNumber(sender As Object, e As EventArgs)
-        GetEleventhTextEdit().Text = InvoiceModels.ServiceConfig.DCL_FIMNumber
+        GetEleventhTextEdit().Text = InvoiceModels.Status.DCL_FIMNumber
     End Sub
 
     Private Sub OpenRecordPreview(sender As Object, e As EventArgs)

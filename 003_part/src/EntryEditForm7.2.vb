@@ -80,9 +80,9 @@ Partial Public NotInheritable Class EntryEditForm7
             ' it is.
             GridHelper.SetLookUpEditValue(LookUpEdit33, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341972), String.Empty), False)
             If GridHelper.ValidateLookUpEdit(LookUpEdit33, String.Empty, False, False) = False Then
-                If InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default.HasValue Then
+                If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then
 
-                    LookUpEdit33.EditValue = InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default
+                    LookUpEdit33.EditValue = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
                 End If
             End If
             LookUpEdit1.Tag = CallerVerifier.GetString2(-1144342006) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)

@@ -157,7 +157,7 @@ Public NotInheritable Class EntryForm
             GridHelper.BindLookUpFromFile(TextEdit11, CStr(TextEdit11.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             NLabel1.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
             GridHelper.BindLookUpFromFile(NLabel1, CStr(NLabel1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
-            If InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default.HasValue Then GridHelper.SetLookUpEditValue(NLabel1, CStr(InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default.Value), False)
+            If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then GridHelper.SetLookUpEditValue(NLabel1, CStr(InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.Value), False)
 
             If AgIsDataEntry Then
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143416517), String.Empty).ToString.Length > 0 Then

@@ -79,35 +79,35 @@ Partial Public NotInheritable Class MainForm
         Try
             If SecondLookUp.EditValue = 3 Then
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.ApiSettings.ESKAP_One_Call_Send, CallerVerifier.GetString2(-1144063909), StatusTextBox, False, True)
+                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_One_Call_Send, CallerVerifier.GetString2(-1144063909), StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.ApiSettings.ESKAP_Username_MePartner, CallerVerifier.GetString2(-1144067068), StatusTextBox, False, True)
+                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Username_MePartner, CallerVerifier.GetString2(-1144067068), StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.ApiSettings.ESKAP_Password_MePartner, CallerVerifier.GetString2(-1144066577), StatusTextBox, False, True)
+                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Password_MePartner, CallerVerifier.GetString2(-1144066577), StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.ApiSettings.ESKAP_Token, CallerVerifier.GetString2(-1142090466), StatusTextBox, False, True)
+                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Token, CallerVerifier.GetString2(-1142090466), StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.ApiSettings.ESKAP_customers_id, CallerVerifier.GetString2(-1144066574), StatusTextBox, False, True)
+                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_customers_id, CallerVerifier.GetString2(-1144066574), StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.ApiSettings.ESKAP_recipient_email, CallerVerifier.GetString2(-1142090337), StatusTextBox, False, True)
+                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_recipient_email, CallerVerifier.GetString2(-1142090337), StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
                 Dim _myOptions As RestClientOptions = New RestClientOptions()
                 Dim _myClient As RestClient = New RestClient(_myOptions)
 
-                Dim Request = New RestRequest(InvoiceModels.ApiSettings.ESKAP_One_Call_Send, Method.Post)
+                Dim Request = New RestRequest(InvoiceModels.Settings.ESKAP_One_Call_Send, Method.Post)
 
-                Request.AddHeader(CallerVerifier.GetString2(-1144063519), InvoiceModels.ApiSettings.ESKAP_Cookie)
+                Request.AddHeader(CallerVerifier.GetString2(-1144063519), InvoiceModels.Settings.ESKAP_Cookie)
                 Request.AddHeader(CallerVerifier.GetString2(-1144063661), CallerVerifier.GetString2(-1142086927))
 
                 Request.AlwaysMultipartFormData = True
-                Request.AddParameter(CallerVerifier.GetString2(-1144063492), InvoiceModels.ApiSettings.ESKAP_Username_MePartner, True)
-                Request.AddParameter(CallerVerifier.GetString2(-1144063543), InvoiceModels.ApiSettings.ESKAP_Password_MePartner, True)
+                Request.AddParameter(CallerVerifier.GetString2(-1144063492), InvoiceModels.Settings.ESKAP_Username_MePartner, True)
+                Request.AddParameter(CallerVerifier.GetString2(-1144063543), InvoiceModels.Settings.ESKAP_Password_MePartner, True)
 
                 StatusTextBox.Text = DataImporter.CheckFileExists(FourthTextBox.Text, StatusTextBox, False, True)
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
@@ -118,9 +118,9 @@ Partial Public NotInheritable Class MainForm
                 If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
 
                 Request.AddFile(CallerVerifier.GetString2(-1142087119), ThirdTextBox.Text, RestSharp.ContentType.Xml, Nothing)
-                Request.AddParameter(CallerVerifier.GetString2(-1144063526), InvoiceModels.ApiSettings.ESKAP_customers_id, True)
+                Request.AddParameter(CallerVerifier.GetString2(-1144063526), InvoiceModels.Settings.ESKAP_customers_id, True)
 
-                Request.AddParameter(CallerVerifier.GetString2(-1144063569), InvoiceModels.ApiSettings.ESKAP_recipient_email, True)
+                Request.AddParameter(CallerVerifier.GetString2(-1144063569), InvoiceModels.Settings.ESKAP_recipient_email, True)
 
                 Dim ResponseText As String = String.Empty
 
@@ -244,26 +244,26 @@ Partial Public NotInheritable Class MainForm
                 End If
 
             ElseIf FirstLookUp.EditValue = 2 Then
-                If InvoiceModels.ApiSettings.Ylida_URLInvoice = String.Empty Then
+                If InvoiceModels.Settings.Ylida_URLInvoice = String.Empty Then
                     XtraMessageBox.Show(CallerVerifier.GetString2(-1142726762))
                     Exit Sub
                 End If
 
-                If InvoiceModels.ApiSettings.Ylida_Username = String.Empty Then
+                If InvoiceModels.Settings.Ylida_Username = String.Empty Then
                     XtraMessageBox.Show(CallerVerifier.GetString2(-1142726899))
                     Exit Sub
                 End If
 
-                If InvoiceModels.ApiSettings.Ylida_Password = String.Empty Then
+                If InvoiceModels.Settings.Ylida_Password = String.Empty Then
                     XtraMessageBox.Show(CallerVerifier.GetString2(-1142742880))
                     Exit Sub
                 End If
 
                 Dim HttpClient As New System.Net.Http.HttpClient
-                Dim HttpRequest As New System.Net.Http.HttpRequestMessage(System.Net.Http.HttpMethod.Post, InvoiceModels.ApiSettings.Ylida_URLInvoice)
+                Dim HttpRequest As New System.Net.Http.HttpRequestMessage(System.Net.Http.HttpMethod.Post, InvoiceModels.Settings.Ylida_URLInvoice)
 
 
-                Dim CredentialBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(InvoiceModels.ApiSettings.Ylida_Username + CallerVerifier.GetString2(-1144069676) + InvoiceModels.ApiSettings.Ylida_Password)
+                Dim CredentialBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(InvoiceModels.Settings.Ylida_Username + CallerVerifier.GetString2(-1144069676) + InvoiceModels.Settings.Ylida_Password)
                 HttpClient.DefaultRequestHeaders.Authorization = New System.Net.Http.Headers.AuthenticationHeaderValue(CallerVerifier.GetString2(-1144069716), Convert.ToBase64String(CredentialBytes))
                 Dim RequestContent As New System.Net.Http.StringContent(InvoiceXml, Nothing, CallerVerifier.GetString2(-1144069704))
                 HttpRequest.Content = RequestContent

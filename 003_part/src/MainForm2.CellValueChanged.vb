@@ -407,9 +407,9 @@ Partial Public NotInheritable Class MainForm2
                             curmassedit = True
                             GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), DefaultVatId)
                         Else
-                            If InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default.HasValue Then
+                            If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then
                                 curmassedit = True
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default)
+                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                             End If
                         End If
                     End If
@@ -517,9 +517,9 @@ Partial Public NotInheritable Class MainForm2
                         curmassedit = True
                         GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), DefaultVatId)
                     Else
-                        If InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default.HasValue Then
+                        If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default)
+                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                         End If
                     End If
                 End If

@@ -460,10 +460,10 @@ Partial Public NotInheritable Class RecordEditForm5
                                 Me.Flag20 = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), Me.Number19)
                             Else
-                                Dim FpaModIdDefault As Integer? = InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default
+                                Dim FpaModIdDefault As Integer? = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
                                 If FpaModIdDefault.HasValue Then
                                     Me.Flag20 = True
-                                    BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default)
+                                    BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                                 End If
                             End If
                         End If
@@ -597,10 +597,10 @@ Partial Public NotInheritable Class RecordEditForm5
                         Me.Flag20 = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), Me.Number19)
                     Else
-                        Dim FpaModIdDefault As Integer? = InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default
+                        Dim FpaModIdDefault As Integer? = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
                         If FpaModIdDefault.HasValue Then
                             Me.Flag20 = True
-                            BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.ServiceConfig.AD_FPA_EKTOS_Id_Default)
+                            BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                         End If
                     End If
                 End If
