@@ -64,6 +64,10 @@ Partial Public NotInheritable Class DataAccess
     End Try
   End Function
 
+  Public Shared Function ExecuteScalarToInt16FromConnString(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Int32
+    Return ExecuteScalarInt(sql_command, ConnectToSql, Time_Out)
+  End Function
+
   Public Shared Function ExecuteScalarToByteFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Byte
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
     Dim com As New SqlCommand(sql_command, con)

@@ -45,6 +45,24 @@ Partial Public NotInheritable Class DataAccess
     Public Shared ReservedValue As String
     Public Shared IsDirty As Boolean = False
     Public Shared IsAutoStartEnabled As Boolean = True
+    ' Read by the forms under these names; nothing in the source sets them except IsLocalMode and
+    ' the query text BaseUrl, which the forms set themselves.
+    Public Shared IsLocalMode As Boolean = False
+    Public Shared BaseUrl As String
+    Public Shared BaseFolder As String = String.Empty
+    Public Shared SelectCommand As String
+    Public Shared ConnectionString3 As String
+    Public Shared Yes2 As String
+    Public Shared No2 As String
+
+    ''' <summary>
+    ''' The settings key under the name some forms use.
+    ''' </summary>
+    Public Shared ReadOnly Property RegistryStore As RegistryKey
+        Get
+            Return SettingsKey
+        End Get
+    End Property
     Private Shared ServerComboBox As ComboBox
     Private Shared DatabaseLookUp As LookUpEdit
     Private Shared TrustedConnectionCheck As CheckBox
