@@ -43,7 +43,7 @@ Partial Module PaymentGateway2
                 Return ""
             End If
             If apiResponse <> String.Empty Then
-                Dim jsonParse2 As Text.Json.Nodes.JsonNode = Text.Json.JsonSerializer.Deserialize(Of Text.Json.Nodes.JsonNode)(apiResponse, Nothing)
+                Dim jsonParse2 As Text.Json.Nodes.JsonNode = Text.Json.JsonSerializer.Deserialize(Of Text.Json.Nodes.JsonNode)(apiResponse)
 
                 ' "data" must be a JSON object; each property value supplies slug and uuid, and
                 ' its key is ignored. A missing or non-object "data" throws into the outer

@@ -25,6 +25,7 @@ namespace WinSCP
         internal FtpRemote(SessionOptions options)
         {
             client = new FtpClient(options.HostName, options.UserName, options.Password, options.PortNumber == 0 ? 21 : options.PortNumber);
+            client.Config.ConnectTimeout = (int)options.Timeout.TotalMilliseconds;
             client.Connect();
         }
 
@@ -71,6 +72,7 @@ namespace WinSCP
                 throw new ArgumentException("SessionOptions.SshHostKeyFingerprint has to be set for SFTP.");
             string expected = fingerprint.Split(' ').Last().TrimEnd('=');
             client = new SftpClient(options.HostName, options.PortNumber == 0 ? 22 : options.PortNumber, options.UserName, options.Password);
+            client.ConnectionInfo.Timeout = options.Timeout;
             client.HostKeyReceived += (sender, e) =>
                 e.CanTrust = expected == e.FingerPrintSHA256.TrimEnd('=') || string.Equals(expected, e.FingerPrintMD5, StringComparison.OrdinalIgnoreCase);
             client.Connect();

@@ -26,6 +26,9 @@ namespace WinSCP
         public string UserName { get; set; }
         public string Password { get; set; }
 
+        /// <summary>How long connecting may take.</summary>
+        public TimeSpan Timeout { get; set; } = TimeSpan.FromSeconds(15);
+
         /// <summary>The SFTP server's key as WinSCP writes it ("ssh-ed25519 255 SHA-256 text" or MD5 "xx:xx:…"); an SFTP session needs it.</summary>
         public string SshHostKeyFingerprint { get; set; }
     }
