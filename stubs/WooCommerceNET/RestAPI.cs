@@ -116,15 +116,18 @@ namespace WooCommerceNET
 
         private static string Escape(string value) => Uri.EscapeDataString(value ?? string.Empty);
 
-        /// <summary>Adds the OAuth 1.0a parameters and their signature (the secret and "&" as key).</summary>
+        /// <summary>
+        /// Adds the OAuth 1.0a parameters and their signature as WooCommerce checks it: the method,
+        /// the escaped address and the escaped key=value pairs sorted by key, signed with the secret and "&amp;".
+        /// </summary>
         private void SignOAuth(string method, string address, List<KeyValuePair<string, string>> query)
         {
             query.Add(new KeyValuePair<string, string>("oauth_consumer_key", key));
             query.Add(new KeyValuePair<string, string>("oauth_nonce", Guid.NewGuid().ToString("N")));
             query.Add(new KeyValuePair<string, string>("oauth_signature_method", "HMAC-SHA256"));
             query.Add(new KeyValuePair<string, string>("oauth_timestamp", ((long)(DateTime.UtcNow - new DateTime(1970, 1, 1)).TotalSeconds).ToString(CultureInfo.InvariantCulture)));
-            string parameters = string.Join("&", query.Select(p => Escape(p.Key) + "=" + Escape(p.Value)).OrderBy(p => p, StringComparer.Ordinal));
-            string baseText = method + "&" + Escape(address) + "&" + Escape(parameters);
+            string parameters = string.Join("%26", query.OrderBy(p => p.Key, StringComparer.Ordinal).Select(p => Escape(p.Key) + "%3D" + Escape(p.Value)));
+            string baseText = method + "&" + Escape(address) + "&" + parameters;
             using (var hmac = new HMACSHA256(Encoding.UTF8.GetBytes(secret + "&")))
                 query.Add(new KeyValuePair<string, string>("oauth_signature", Convert.ToBase64String(hmac.ComputeHash(Encoding.UTF8.GetBytes(baseText)))));
         }
