@@ -38,11 +38,11 @@ Partial Public NotInheritable Class BandedReport
     Friend WithEvents cell4 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cell5 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents parameter1 As DevExpress.XtraReports.Parameters.Parameter
-    Friend WithEvents parameter22 As DevExpress.XtraReports.Parameters.Parameter
+    Friend WithEvents parameter2 As DevExpress.XtraReports.Parameters.Parameter
     Friend WithEvents label3 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents label4 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents detailReport2 As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents detailBand32 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents detailBand3 As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents cell6 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cell7 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents label5 As DevExpress.XtraReports.UI.XRLabel
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class BandedReport
     Friend WithEvents cell14 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents pageInfo2 As DevExpress.XtraReports.UI.XRPageInfo
     Friend WithEvents detailReport3 As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents detailBand42 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents detailBand4 As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents groupHeader3 As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents line4 As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents label14 As DevExpress.XtraReports.UI.XRLabel
@@ -102,88 +102,88 @@ Partial Public NotInheritable Class BandedReport
     Friend WithEvents cell24 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cell25 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cell26 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents line5 As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents _xrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents line22 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents dateEndLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents groupFooter4 As DevExpress.XtraReports.UI.GroupFooterBand
     Friend WithEvents detailReport5 As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents detailBand6 As DevExpress.XtraReports.UI.DetailBand
-    Friend WithEvents groupHeader5 As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents detail6 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents groupHeader44 As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents table8 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents row8 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents cell27 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell28 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell29 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents line6 As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents label18 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents groupFooter5 As DevExpress.XtraReports.UI.GroupFooterBand
-    Friend WithEvents table9 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents row9 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents cell30 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell31 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell32 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell33 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents label19 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents label20 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents table10 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents row10 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents cell34 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell35 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell36 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents label21 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents tableRow17 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell18 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell19 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell20 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents line13 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents label142 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents groupFooter15 As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents table16 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tableRow25 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell21 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell26 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell29 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell33 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents label23 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label41 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents table24 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tableRow9 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell27 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell28 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell39 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents label36 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents label22 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrLabel23 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrTableCell37 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell38 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell39 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell40 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents label24 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrLabel25 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrLabel26 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrTableCell41 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell42 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrLabel27 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _detailReportBand6 As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents _detailBand7 As DevExpress.XtraReports.UI.DetailBand
-    Friend WithEvents groupHeader6 As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents _groupFooterBand6 As DevExpress.XtraReports.UI.GroupFooterBand
-    Friend WithEvents _detailReportBand7 As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents detailBand8 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents label49 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents tableCell10 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell34 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell35 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell36 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents label37 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label79 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label80 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents tableCell12 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell40 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents label57 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents detailReport42 As DevExpress.XtraReports.UI.DetailReportBand
+    Friend WithEvents detail43 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents groupHeader48 As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents groupFooter85 As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents detailReport46 As DevExpress.XtraReports.UI.DetailReportBand
+    Friend WithEvents detail47 As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents groupHeader7 As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents _xrLabel28 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrLine7 As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents _xrTable11 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents _xrTableRow11 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents _xrTableCell43 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell44 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell45 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell46 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrLabel29 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrLine8 As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents table12 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents row12 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents _xrTableCell47 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents cell48 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell49 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell50 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTable13 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents _xrTableRow13 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents _xrTableCell51 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell52 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell53 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell54 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell55 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTable14 As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents _xrTableRow14 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents cell56 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell57 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell58 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell59 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrTableCell60 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _xrLabel30 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label81 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents line50 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents table51 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tableRow60 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell61 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell62 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell63 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell64 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents label82 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents line58 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents table59 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tableRow52 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell53 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell54 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell55 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell56 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents table65 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tableRow66 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell67 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell68 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell69 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell70 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell71 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents table72 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tableRow73 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents tableCell74 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell75 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell76 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell77 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents tableCell78 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents label83 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents label31 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _xrLabel32 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents label33 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents label34 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents label35 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents groupFooter7 As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents label84 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label38 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label29 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label30 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents groupFooter45 As DevExpress.XtraReports.UI.GroupFooterBand
 End Class

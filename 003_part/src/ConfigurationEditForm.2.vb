@@ -4,7 +4,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
     Friend WithEvents _titleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _documentTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _refreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _timer As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents _shipmentTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _shipmentLabel As DevExpress.XtraEditors.LabelControl
 
@@ -15,10 +15,10 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 Dim xe As XElement = XDocument.Load(xmlsetting).Root
                 ' Each lookup feeds one fixed element: unit to columns view, category to grouping,
                 ' supplier to filter columns, and location to summary.
-                xe.Element("setting_columns_view").Value = AppHelper.GetLookUpValueOrNull(_unitLookUp, False)
-                xe.Element("group_by_field_name").Value = AppHelper.GetLookUpValueOrNull(_categoryLookUp, False)
-                xe.Element("columns_show_filter").Value = AppHelper.GetLookUpValueOrNull(_supplierLookUp, False)
-                xe.Element("field_summary").Value = AppHelper.GetLookUpValueOrNull(_locationLookUp, False)
+                xe.Element("setting_columns_view").Value = AppHelper.GetLookUpValueOrNull(VsonLic, False)
+                xe.Element("group_by_field_name").Value = AppHelper.GetLookUpValueOrNull(SvLicKeyBuy, False)
+                xe.Element("columns_show_filter").Value = AppHelper.GetLookUpValueOrNull(Lyil, False)
+                xe.Element("field_summary").Value = AppHelper.GetLookUpValueOrNull(SvLicExt, False)
                 ' The file is written only after all four elements are set. If one element is
                 ' absent, Element returns Nothing and the assignment throws, so the empty Catch
                 ' leaves the file unchanged.

@@ -9,68 +9,68 @@ Partial Public NotInheritable Class ConfigurationEditForm
     ''' WithEvents lets Handles clauses bind to these controls; assigning another control to one of
     ''' these fields moves those handlers to the new instance.
     ''' </summary>
-    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _buttonPanel As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents _closeButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _detailsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _searchTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _searchButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblTxt24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Button3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TxtLicenseNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Button2 As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
     ''' A Windows Forms Timer raises Tick on the UI thread, so its handler can update controls
     ''' directly but blocks the form while it runs.
     ''' </summary>
     Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
-    Friend WithEvents _clearButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _codeTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _codeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _nameTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _descriptionTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _priceTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _priceLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _quantityTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _quantityLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _categoryLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _categoryLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _supplierLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _supplierLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _unitLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _unitLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _photoPicture As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _browseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _clearPhotoButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _notesTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _notesLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _skuTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _barcodeTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _barcodeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _optionsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _optionsLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _applyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _statusLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _regionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _resetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _printButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _exportButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _ownerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _ownerTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _dateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _typeComboBox As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _locationLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _locationLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _warehouseLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _warehouseLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _carrierLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _trackingTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _trackingLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _referenceTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _currencyLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _currencyLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _commentTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Button1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SvRemoteDBKey As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTxt18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SirketKodu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTxt9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LictypeCb As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTxt8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtDbSize As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTxt7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtCrmCompanyId As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTxt6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SvLicKeyBuy As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblTxt5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Lyil As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblTxt4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents VsonLic As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblTxt3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents sbyeni As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TxtDbPass As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents KolonAdı9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TxtCrmId As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtFirma As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents KolonAdı8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblTxt1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SmtpPrt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblCrmFirmId As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnCompanyCodeList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblTxt13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtSqlServer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblTxt12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtDbSrv As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SvLicExt As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblTxt11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblTxt10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CrmFirmId As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblSqlServer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CmbApplicationLayer As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TxtSqlPassword As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LblSqlPassword As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtCrmNotification As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CmbDatabaseLayer As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LblCrmNotification As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents KolonAdı2 As DevExpress.XtraEditors.TextEdit
 
     Dim _isNewRecord As Boolean
     Dim _recordId As Integer

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class ConfigurationForm
     ''' Assigning another instance to a WithEvents field moves its Handles-clause handlers to the
     ''' new object and detaches them from the old one.
     ''' </summary>
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents _mainBar As DevExpress.XtraBars.Bar
     Friend WithEvents _statusBar As DevExpress.XtraBars.Bar
     Friend WithEvents _barButton1 As DevExpress.XtraBars.BarButtonItem
@@ -30,21 +30,21 @@ Partial Public NotInheritable Class ConfigurationForm
     Friend WithEvents _gridTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _dataGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _colorTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _colorGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _checkedComboBoxLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkedComboBoxLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GroupControl62 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl82 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpSource As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _footerGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _colorEdit1 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorSwatchLabel1 As Label
-    Friend WithEvents _colorEdit2 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorSwatchLabel2 As Label
-    Friend WithEvents _alternateColorEdit As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _alternateLabel As Label
-    Friend WithEvents _borderColorEdit As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _borderLabel As Label
-    Friend WithEvents _colorsCaption As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _searchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents HeaderColorEdit As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents HeaderLabel As Label
+    Friend WithEvents RowColorEdit As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents RowLabel As Label
+    Friend WithEvents AlternateColorEdit As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents AlternateLabel As Label
+    Friend WithEvents BorderColorEdit As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents BorderLabel As Label
+    Friend WithEvents SearchLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GridView As DevExpress.XtraGrid.Views.Grid.GridView
 
     ''' <summary>
     ''' Field initializers run before the constructor body, so this caption is fetched once per

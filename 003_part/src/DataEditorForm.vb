@@ -18,69 +18,69 @@ Partial Public NotInheritable Class DataEditorForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _mainTabs As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _detailsTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _okButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents _contextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _copyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _contextMenuSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _pasteMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _clearMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _detailsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _logoPicture As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents _referenceTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _responseTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _requestTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _browseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _responseMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _sendButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _requestMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _titleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _refreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _sessionTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _sessionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _printButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _amountLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _qrPicture As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _transactionTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _transactionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _logTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _logMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _copyLogButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logFilterTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _logFilterLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _logClearButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logPathTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _logPathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _logOpenButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logExportButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logSizeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _logSizeTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _logRefreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logSaveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logCountLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _logNextButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logPrevButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logPageLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _logFirstButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logLastButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logDeleteButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _logInfoLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _merchantTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _autoPrintCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _reprintCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _terminalTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _terminalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _confirmCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _statusPicture As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _hintLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _noteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _noteTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _enableCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents xtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents templatePriceRate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateTab As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents validDays As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents ctx As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ItemBrowse As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents templateLogo As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents templateAddr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents xtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents xtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents templateLogoRedo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents termDesc As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents templateLogoSelect As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents taxInvoiceRemark As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl34 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl48 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateMail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ServiceFeeRate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents templateBank As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents xtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents templateRemarkMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents latePaymentCharged As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateTel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents VatAmount As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templatePrice As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClearSelect As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateIncludeTaxVat As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents akedDaysChanged As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents templateCondition As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateFooter As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateTax As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents templatePayment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents templateDelivery As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents variableTax As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents taxInvoiceHeader As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents taxInvoiceCondition As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl44 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents variableBankIncluded As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stockItemCycleCount As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents stockItemSellByExpire As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl46 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents stockItemMandatorySerial As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl62 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents taxInvoiceFooter As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TelephoneNumbertextEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stockItemReturn As DevExpress.XtraEditors.CheckEdit
 
     Private _elapsedTime As TimeSpan
     Dim _responseCode As String = String.Empty
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class DataEditorForm
         _serviceId = serviceId
         ' Only paymentMode 8 checks the box. Any other value, including the default 0, leaves it
         ' unchecked.
-        _reprintCheckBox.Checked = IIf(paymentMode = 8, True, False)
+        stockItemSellByExpire.Checked = IIf(paymentMode = 8, True, False)
         ' This is called directly with no sender or event args, so the handler must accept Nothing
         ' for both.
         UpdateCheckText(Nothing, Nothing)
@@ -110,35 +110,35 @@ Partial Public NotInheritable Class DataEditorForm
         If ViewMode > 0 Then
             ' Rounded away from zero to two places, so 2.345 shows as 2.35 where default banker's
             ' rounding would give 2.34.
-            _referenceTextBox.EditValue = Math.Round(amount, 2, MidpointRounding.AwayFromZero)
+            templateAddr.EditValue = Math.Round(amount, 2, MidpointRounding.AwayFromZero)
             ' Stages 0 to 2 use ProjectId 1, 7 and 8 use 4, and 9 and 10 use 5. Stages 3 to 6 keep
             ' ProjectId 0 and hide OK. A stage above 10 changes neither the tab text nor
             ' ProjectId.
             If _stage < 3 Then
-                _detailsTabPage.Text = CallerVerifier.GetString2(-1142075668)
+                xtraTabPage1.Text = CallerVerifier.GetString2(-1142075668)
                 ProjectId = 1
-                _cancelButton.Image = ImageResources.GetBitmap119()
+                templateTab.Image = ImageResources.GetBitmap119()
             ElseIf _stage >= 3 And _stage <= 4 Then
-                _detailsTabPage.Text = CallerVerifier.GetString2(-1142075725)
-                _okButton.Visible = False
+                xtraTabPage1.Text = CallerVerifier.GetString2(-1142075725)
+                templatePriceRate.Visible = False
             ElseIf _stage >= 5 And _stage <= 6 Then
-                _detailsTabPage.Text = CallerVerifier.GetString2(-1142075788)
-                _okButton.Visible = False
+                xtraTabPage1.Text = CallerVerifier.GetString2(-1142075788)
+                templatePriceRate.Visible = False
             ElseIf _stage >= 7 And _stage <= 8 Then
-                _detailsTabPage.Text = CallerVerifier.GetString2(-1142075879)
+                xtraTabPage1.Text = CallerVerifier.GetString2(-1142075879)
                 ProjectId = 4
-                _cancelButton.Image = ImageResources.BitmapResource034()
+                templateTab.Image = ImageResources.BitmapResource034()
             ElseIf _stage >= 9 And _stage <= 10 Then
-                _detailsTabPage.Text = CallerVerifier.GetString2(-1142075436)
+                xtraTabPage1.Text = CallerVerifier.GetString2(-1142075436)
                 ProjectId = 5
-                _logInfoLabel.Text = CallerVerifier.GetString2(-1142075545)
-                _cancelButton.Image = ImageResources.GetProviderLogo()
+                LabelControl44.Text = CallerVerifier.GetString2(-1142075545)
+                templateTab.Image = ImageResources.GetProviderLogo()
             End If
             Try
                 If Not _isReadOnly Then
-                    _sendButton.Text = CallerVerifier.GetString2(-1143037459)
-                    _sendButton.ForeColor = Color.Red
-                    _sendButton.Appearance.Font = New Drawing.Font(CallerVerifier.GetString2(-1144102588), 14.25!, FontStyle.Regular)
+                    templateLogoSelect.Text = CallerVerifier.GetString2(-1143037459)
+                    templateLogoSelect.ForeColor = Color.Red
+                    templateLogoSelect.Appearance.Font = New Drawing.Font(CallerVerifier.GetString2(-1144102588), 14.25!, FontStyle.Regular)
                     ' The first load runs only when the form is editable, ViewMode is 1 to 3 and
                     ' IsKnownTxnType accepts ProjectId.
                     If ViewMode < 4 And PaymentGateway2.IsKnownTxnType(ProjectId) Then
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class DataEditorForm
                                         If ProjectId = 5 Then
                                             Dim neRespSell As BootstrapHelper.ProgressReporter = JsonConvert.DeserializeObject(Of BootstrapHelper.ProgressReporter)(_responseBody, PaymentGateway2.JsonSettings)
                                             If neRespSell IsNot Nothing Then
-                                                _transactionTextBox.Text = neRespSell.sessionId : _transactionTextBox.Visible = True : _browseButton.Visible = True
+                                                templateBank.Text = neRespSell.sessionId : templateBank.Visible = True : templateLogoRedo.Visible = True
                                             End If
                                         Else
                                             ' LastResponse is shared state on PaymentGateway2, so
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class DataEditorForm
                                             ' there.
                                             PaymentGateway2.LastResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(_responseBody, PaymentGateway2.JsonSettings)
                                             If PaymentGateway2.LastResponse Is Nothing Then GoTo ContinuaFaraEroriRamaseamNumerar
-                                            _transactionTextBox.Text = PaymentGateway2.LastResponse.Transaction.id : _transactionTextBox.Visible = True : _browseButton.Visible = True
+                                            templateBank.Text = PaymentGateway2.LastResponse.Transaction.id : templateBank.Visible = True : templateLogoRedo.Visible = True
                                         End If
                                     End If
                                 End If
@@ -215,9 +215,9 @@ Continuare:
                 ' row are the ones used below.
                 _responseCode = dr(CallerVerifier.GetString2(-1144033418)) : _responseBody = dr(CallerVerifier.GetString2(-1142074177))
                 If ViewMode < 3 Then
-                    _logSizeTextBox.Text = dr(CallerVerifier.GetString2(-1144019105)) : ActiveFilter = dr(CallerVerifier.GetString2(-1144110634)) : _logPathTextBox.Text = dr(CallerVerifier.GetString2(-1144010669))
+                    akedDaysChanged.Text = dr(CallerVerifier.GetString2(-1144019105)) : ActiveFilter = dr(CallerVerifier.GetString2(-1144110634)) : templatePrice.Text = dr(CallerVerifier.GetString2(-1144010669))
                     ' The amount is replaced only when these two columns hold equal values.
-                    If dr(CallerVerifier.GetString2(-1144010669)) = dr(CallerVerifier.GetString2(-1144113078)) Then _referenceTextBox.EditValue = dr(CallerVerifier.GetString2(-1144113078))
+                    If dr(CallerVerifier.GetString2(-1144010669)) = dr(CallerVerifier.GetString2(-1144113078)) Then templateAddr.EditValue = dr(CallerVerifier.GetString2(-1144113078))
                 End If
                 If _responseBody.Length > 0 Then
                     If PaymentGateway2.IsKnownTxnType(ProjectId) Then
@@ -228,7 +228,7 @@ Continuare:
                         ' This is the same prefix tested in the first load. Here it locks sending
                         ' and shows an error instead of being skipped.
                         If _responseCode.StartsWith(CallerVerifier.GetString2(-1144033427)) Then
-                            _sendButton.Enabled = False
+                            templateLogoSelect.Enabled = False
                             ' Drops the first nine characters and keeps the rest as the error
                             ' text, so a 15-character code leaves 6 characters. A code shorter
                             ' than nine characters throws here and is caught below.
@@ -241,7 +241,7 @@ Continuare:
                             ' Any stored reply that starts with neither checked prefix counts as
                             ' an existing payment, so sending is disabled before the reply is
                             ' parsed.
-                            _sendButton.Enabled = False
+                            templateLogoSelect.Enabled = False
                             If ProjectId = 5 Then
                                 Dim neRespSell As BootstrapHelper.ProgressReporter = JsonConvert.DeserializeObject(Of BootstrapHelper.ProgressReporter)(_responseBody, PaymentGateway2.JsonSettings)
                                 ' Sending is already disabled at this point, so an unreadable
@@ -250,12 +250,12 @@ Continuare:
                                 If neRespSell Is Nothing Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142074028), 10000) : GoTo DupaCar
                                 ' The amount arrives in hundredths. VB "/" divides in floating
                                 ' point, so 1250 becomes 12.5, not 12.
-                                _sessionTextBox.Text = neRespSell.sessionId : _logFilterTextBox.Text = neRespSell.transactionId : _referenceTextBox.EditValue = neRespSell.amount / 100 : _logMemo.Text = _responseBody
+                                templateMail.Text = neRespSell.sessionId : templateTel.Text = neRespSell.transactionId : templateAddr.EditValue = neRespSell.amount / 100 : templateRemarkMemo.Text = _responseBody
                             Else
                                 PaymentGateway2.LastResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(_responseBody, PaymentGateway2.JsonSettings)
                                 If PaymentGateway2.LastResponse Is Nothing Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142074028), 10000) : GoTo DupaCar
                                 ' Divided by 100 as in the other branch, so 1250 shows as 12.5.
-                                _sessionTextBox.Text = PaymentGateway2.LastResponse.id : _logFilterTextBox.Text = PaymentGateway2.LastResponse.Transaction.id : _referenceTextBox.EditValue = _posTerminal.GetTip() / 100 : _logMemo.Text = PaymentGateway2.FormatTransactionResult(PaymentGateway2.LastResponse)
+                                templateMail.Text = PaymentGateway2.LastResponse.id : templateTel.Text = PaymentGateway2.LastResponse.Transaction.id : templateAddr.EditValue = _posTerminal.GetTip() / 100 : templateRemarkMemo.Text = PaymentGateway2.FormatTransactionResult(PaymentGateway2.LastResponse)
                             End If
                         End If
                     ElseIf _stage >= 3 And _stage <= 6 Then
@@ -263,7 +263,7 @@ Continuare:
                         ' settings apply here, unlike the other branches.
                         _posTransaction = JsonConvert.DeserializeObject(Of PaymentGateway2.CardPaymentDetails)(_responseBody)
                         If _posTransaction Is Nothing Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142074028), 10000) : GoTo DupaCar
-                        _logFilterTextBox.Text = _posTransaction.POS_Trans_TransactionId : _sessionTextBox.Enabled = False : _referenceTextBox.EditValue = _posTransaction.POS_Trans_Amount : _logMemo.Text = PaymentGateway2.FormatCardDetails(_posTransaction)
+                        templateTel.Text = _posTransaction.POS_Trans_TransactionId : templateMail.Enabled = False : templateAddr.EditValue = _posTransaction.POS_Trans_Amount : templateRemarkMemo.Text = PaymentGateway2.FormatCardDetails(_posTransaction)
                     End If
                 End If
 ' Failures to parse jump here, leaving the remaining fields as they were.

@@ -10,51 +10,51 @@ Partial Public NotInheritable Class DataEntryForm3
 #End Region
 
 #Region " Controls "
-    Friend WithEvents xte_FileName As TextEdit
-    Friend WithEvents xte_Separator As TextEdit
+    Friend WithEvents TransparentColor As TextEdit
+    Friend WithEvents TextEdit3 As TextEdit
     Friend WithEvents xte_KeyColumn As ComboBoxEdit
-    Friend WithEvents xte_StartDefaultValues As TextEdit
-    Friend WithEvents xte_LineCount As TextEdit
-    Friend WithEvents xtc_HaveHeaders As CheckEdit
-    Friend WithEvents xte_HeaderLine As TextEdit
-    Friend WithEvents cbi_TableList As CheckEdit
-    Friend WithEvents xte_TableName As TextEdit
-    Friend WithEvents xte_EanColumnName As TextEdit
-    Friend WithEvents xte_PartNumberColumnName As TextEdit
-    Friend WithEvents xte_ModelKodikosColumnName As TextEdit
-    Friend WithEvents xte_QtyColumnName As TextEdit
-    Friend WithEvents xte_PriceSaleColumnName As TextEdit
-    Friend WithEvents xte_PriceBuyColumnName As TextEdit
-    Friend WithEvents xte_CodeColumnName As TextEdit
-    Friend WithEvents xte_MarkColumnName As TextEdit
-    Friend WithEvents xte_ModelColumnName As TextEdit
-    Friend WithEvents xte_SeriaColumnName As TextEdit
-    Friend WithEvents xte_StoreColumnName As TextEdit
-    Friend WithEvents xte_ManufacturerColumnName As TextEdit
-    Friend WithEvents xte_CategoryColumnName As TextEdit
-    Friend WithEvents xte_SupplierColumnName As TextEdit
-    Friend WithEvents xte_FamilyColumnName As TextEdit
-    Friend WithEvents xte_SpecialCodeColumnName As TextEdit
-    Friend WithEvents xte_VatPercent As TextEdit
-    Friend WithEvents xte_WholesalerColumnName As TextEdit
-    Friend WithEvents xte_InternetDescColumnName As TextEdit
-    Friend WithEvents xte_NotesColumnName As TextEdit
-    Friend WithEvents xte_Notes2ColumnName As TextEdit
-    Friend WithEvents xte_NotesPublicColumnName As TextEdit
-    Friend WithEvents xtc_IsMachineColumnName As CheckEdit
-    Friend WithEvents xte_KeywordsColumnName As TextEdit
-    Friend WithEvents xte_LocationColumnName As TextEdit
-    Friend WithEvents xte_NotesClientColumnName As TextEdit
-    Friend WithEvents xte_CrcValueColumnName As TextEdit
-    Friend WithEvents xte_DateUpddateColumnName As TextEdit
-    Friend WithEvents xte_EshopTitleColumnName As TextEdit
-    Friend WithEvents xte_WeightColumnName As TextEdit
-    Friend WithEvents xte_ColorColumnName As TextEdit
+    Friend WithEvents TextEdit37 As TextEdit
+    Friend WithEvents NumericUpDown31 As TextEdit
+    Friend WithEvents CheckEdit1 As CheckEdit
+    Friend WithEvents TextEdit5 As TextEdit
+    Friend WithEvents CheckBox21 As CheckEdit
+    Friend WithEvents TextEdit28 As TextEdit
+    Friend WithEvents NumericUpDown29 As TextEdit
+    Friend WithEvents TextEdit8 As TextEdit
+    Friend WithEvents TextEdit9 As TextEdit
+    Friend WithEvents TextEdit7_3 As TextEdit
+    Friend WithEvents DateTimePicker5_3 As TextEdit
+    Friend WithEvents TextEdit7 As TextEdit
+    Friend WithEvents DateTimePicker1_3 As TextEdit
+    Friend WithEvents TextEdit10 As TextEdit
+    Friend WithEvents TextEdit11 As TextEdit
+    Friend WithEvents TextEdit12 As TextEdit
+    Friend WithEvents NumericUpDown20 As TextEdit
+    Friend WithEvents TextEdit2_4 As TextEdit
+    Friend WithEvents TextEdit13 As TextEdit
+    Friend WithEvents TextEdit14 As TextEdit
+    Friend WithEvents TextEdit15 As TextEdit
+    Friend WithEvents TextEdit16 As TextEdit
+    Friend WithEvents TextEdit17 As TextEdit
+    Friend WithEvents TextEdit18 As TextEdit
+    Friend WithEvents Panel1_7 As TextEdit
+    Friend WithEvents Panel10 As TextEdit
+    Friend WithEvents Panel9 As TextEdit
+    Friend WithEvents NumericUpDown23_3 As TextEdit
+    Friend WithEvents TextEdit1_9 As CheckEdit
+    Friend WithEvents TextEdit19 As TextEdit
+    Friend WithEvents TextEdit20 As TextEdit
+    Friend WithEvents ComboBox5_35 As TextEdit
+    Friend WithEvents NumericUpDown1 As TextEdit
+    Friend WithEvents TextEdit1_7 As TextEdit
+    Friend WithEvents TextEdit6 As TextEdit
+    Friend WithEvents TextEdit1 As TextEdit
+    Friend WithEvents CurrencyKES As TextEdit
     Friend WithEvents xte_WebTitleColumnName As TextEdit
     Friend WithEvents xte_Notes3ColumnName As TextEdit
-    Friend WithEvents pbr_percentDone As ProgressBarControl
-    Friend WithEvents lbl_Progress As LabelControl
-    Friend WithEvents xtc_AutoHide As LabelControl
+    Friend WithEvents ProgressBar1 As ProgressBarControl
+    Friend WithEvents Label110 As LabelControl
+    Friend WithEvents Label108 As LabelControl
 #End Region
 
 #Region " Methods "
@@ -64,18 +64,18 @@ Partial Public NotInheritable Class DataEntryForm3
         Try
             ' An empty path means the dialog was cancelled, so nothing is loaded and every field
             ' keeps its current value.
-            _configPath = AppHelper.ShowOpenFileDialog(CallerVerifier.GetString2(-1144010948), xte_FileName.Text)
+            _configPath = AppHelper.ShowOpenFileDialog(CallerVerifier.GetString2(-1144010948), TransparentColor.Text)
             If _configPath.Length = 0 Then Exit Sub
             Dim xe As XElement = XDocument.Load(_configPath).Root
             ' Each setting has its own Try so that a missing element, whose lookup returns Nothing
             ' and fails on .Value, or a value that does not parse skips only that field. The rest
             ' still load, and skipped fields are not cleared.
             Try
-                xte_FileName.EditValue = xe.Element(CallerVerifier.GetString2(-1144163779)).Value
+                TransparentColor.EditValue = xe.Element(CallerVerifier.GetString2(-1144163779)).Value
             Catch
             End Try
             Try
-                xte_Separator.EditValue = xe.Element(CallerVerifier.GetString2(-1143323445)).Value
+                TextEdit3.EditValue = xe.Element(CallerVerifier.GetString2(-1143323445)).Value
             Catch
             End Try
             Try
@@ -83,69 +83,69 @@ Partial Public NotInheritable Class DataEntryForm3
             Catch
             End Try
             Try
-                xte_StartDefaultValues.EditValue = AppHelper.ParseIntOrNull(xe.Element(CallerVerifier.GetString2(-1144293758)).Value)
+                TextEdit37.EditValue = AppHelper.ParseIntOrNull(xe.Element(CallerVerifier.GetString2(-1144293758)).Value)
             Catch
             End Try
             Try
                 ' Boolean.Parse accepts only "True" or "False", ignoring case; any other text
                 ' leaves the check box as it was.
-                xtc_HaveHeaders.Checked = Boolean.Parse(xe.Element(CallerVerifier.GetString2(-1143563161)).Value)
+                CheckEdit1.Checked = Boolean.Parse(xe.Element(CallerVerifier.GetString2(-1143563161)).Value)
             Catch
             End Try
             Try
-                xte_HeaderLine.EditValue = xe.Element(CallerVerifier.GetString2(-1143563298)).Value
+                TextEdit5.EditValue = xe.Element(CallerVerifier.GetString2(-1143563298)).Value
             Catch
             End Try
             Try
-                cbi_TableList.Checked = Boolean.Parse(xe.Element(CallerVerifier.GetString2(-1143171483)).Value)
+                CheckBox21.Checked = Boolean.Parse(xe.Element(CallerVerifier.GetString2(-1143171483)).Value)
             Catch
             End Try
             Try
-                xte_TableName.EditValue = xe.Element(CallerVerifier.GetString2(-1143171479)).Value
+                TextEdit28.EditValue = xe.Element(CallerVerifier.GetString2(-1143171479)).Value
             Catch
             End Try
             Try
-                xte_EanColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563275)).Value
+                NumericUpDown29.EditValue = xe.Element(CallerVerifier.GetString2(-1143563275)).Value
             Catch
             End Try
             Try
-                xte_PartNumberColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563928)).Value
+                TextEdit8.EditValue = xe.Element(CallerVerifier.GetString2(-1143563928)).Value
             Catch
             End Try
             Try
-                xte_ModelKodikosColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563296)).Value
+                TextEdit9.EditValue = xe.Element(CallerVerifier.GetString2(-1143563296)).Value
             Catch
             End Try
             Try
-                xte_QtyColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563877)).Value
+                TextEdit7_3.EditValue = xe.Element(CallerVerifier.GetString2(-1143563877)).Value
             Catch
             End Try
             Try
-                xte_PriceSaleColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563755)).Value
+                DateTimePicker5_3.EditValue = xe.Element(CallerVerifier.GetString2(-1143563755)).Value
             Catch
             End Try
             Try
-                xte_PriceBuyColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563896)).Value
+                TextEdit7.EditValue = xe.Element(CallerVerifier.GetString2(-1143563896)).Value
             Catch
             End Try
             Try
-                xte_CodeColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563736)).Value
+                DateTimePicker1_3.EditValue = xe.Element(CallerVerifier.GetString2(-1143563736)).Value
             Catch
             End Try
             Try
-                xte_MarkColumnName.EditValue = AppHelper.ParseIntOrNull(xe.Element(CallerVerifier.GetString2(-1144339634)).Value)
+                TextEdit10.EditValue = AppHelper.ParseIntOrNull(xe.Element(CallerVerifier.GetString2(-1144339634)).Value)
             Catch
             End Try
             Try
-                xte_ModelColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563717)).Value
+                TextEdit11.EditValue = xe.Element(CallerVerifier.GetString2(-1143563717)).Value
             Catch
             End Try
             Try
-                xte_SeriaColumnName.EditValue = AppHelper.ParseIntOrNull(xe.Element(CallerVerifier.GetString2(-1144339952)).Value)
+                TextEdit12.EditValue = AppHelper.ParseIntOrNull(xe.Element(CallerVerifier.GetString2(-1144339952)).Value)
             Catch
             End Try
             Try
-                xte_StoreColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563767)).Value
+                NumericUpDown20.EditValue = xe.Element(CallerVerifier.GetString2(-1143563767)).Value
             Catch
             End Try
             Try
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class DataEntryForm3
             Catch
             End Try
             Try
-                xte_ManufacturerColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563704)).Value
+                TextEdit2_4.EditValue = xe.Element(CallerVerifier.GetString2(-1143563704)).Value
             Catch
             End Try
             Try
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class DataEntryForm3
             Catch
             End Try
             Try
-                xte_CategoryColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563654)).Value
+                TextEdit13.EditValue = xe.Element(CallerVerifier.GetString2(-1143563654)).Value
             Catch
             End Try
             Try
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class DataEntryForm3
             Catch
             End Try
             Try
-                xte_SupplierColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563625)).Value
+                TextEdit14.EditValue = xe.Element(CallerVerifier.GetString2(-1143563625)).Value
             Catch
             End Try
             Try
@@ -177,71 +177,71 @@ Partial Public NotInheritable Class DataEntryForm3
             Catch
             End Try
             Try
-                xte_FamilyColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563919)).Value
+                TextEdit15.EditValue = xe.Element(CallerVerifier.GetString2(-1143563919)).Value
             Catch
             End Try
             Try
-                xte_SpecialCodeColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563808)).Value
+                TextEdit16.EditValue = xe.Element(CallerVerifier.GetString2(-1143563808)).Value
             Catch
             End Try
             Try
-                xte_VatPercent.EditValue = xe.Element(CallerVerifier.GetString2(-1143563772)).Value
+                TextEdit17.EditValue = xe.Element(CallerVerifier.GetString2(-1143563772)).Value
             Catch
             End Try
             Try
-                xte_WholesalerColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143564265)).Value
+                TextEdit18.EditValue = xe.Element(CallerVerifier.GetString2(-1143564265)).Value
             Catch
             End Try
             Try
-                xte_InternetDescColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563683)).Value
+                Panel1_7.EditValue = xe.Element(CallerVerifier.GetString2(-1143563683)).Value
             Catch
             End Try
             Try
-                xte_NotesColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143564284)).Value
+                Panel10.EditValue = xe.Element(CallerVerifier.GetString2(-1143564284)).Value
             Catch
             End Try
             Try
-                xte_Notes2ColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563968)).Value
+                Panel9.EditValue = xe.Element(CallerVerifier.GetString2(-1143563968)).Value
             Catch
             End Try
             Try
-                xte_NotesPublicColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143564236)).Value
+                NumericUpDown23_3.EditValue = xe.Element(CallerVerifier.GetString2(-1143564236)).Value
             Catch
             End Try
             Try
-                xtc_IsMachineColumnName.Checked = Boolean.Parse(xe.Element(CallerVerifier.GetString2(-1143563052)).Value)
+                TextEdit1_9.Checked = Boolean.Parse(xe.Element(CallerVerifier.GetString2(-1143563052)).Value)
             Catch
             End Try
             Try
-                xte_KeywordsColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1144123753)).Value
+                TextEdit19.EditValue = xe.Element(CallerVerifier.GetString2(-1144123753)).Value
             Catch
             End Try
             Try
-                xte_LocationColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563067)).Value
+                TextEdit20.EditValue = xe.Element(CallerVerifier.GetString2(-1143563067)).Value
             Catch
             End Try
             Try
-                xte_NotesClientColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563486)).Value
+                ComboBox5_35.EditValue = xe.Element(CallerVerifier.GetString2(-1143563486)).Value
             Catch
             End Try
             Try
-                xte_CrcValueColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563471)).Value
+                NumericUpDown1.EditValue = xe.Element(CallerVerifier.GetString2(-1143563471)).Value
             Catch
             End Try
             Try
-                xte_DateUpddateColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563437)).Value
+                TextEdit1_7.EditValue = xe.Element(CallerVerifier.GetString2(-1143563437)).Value
             Catch
             End Try
             Try
-                xte_EshopTitleColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563520)).Value
+                TextEdit6.EditValue = xe.Element(CallerVerifier.GetString2(-1143563520)).Value
             Catch
             End Try
             Try
-                xte_WeightColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563455)).Value
+                TextEdit1.EditValue = xe.Element(CallerVerifier.GetString2(-1143563455)).Value
             Catch
             End Try
             Try
-                xte_ColorColumnName.EditValue = xe.Element(CallerVerifier.GetString2(-1143563018)).Value
+                CurrencyKES.EditValue = xe.Element(CallerVerifier.GetString2(-1143563018)).Value
             Catch
             End Try
             Try
@@ -277,11 +277,11 @@ Partial Public NotInheritable Class DataEntryForm3
 
     Private Sub ImportCsvFile()
         Try
-            If xte_FileName.Text.Length = 0 Then
+            If TransparentColor.Text.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788323)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Exit Sub
             End If
-            If Not IO.File.Exists(xte_FileName.Text) Then
+            If Not IO.File.Exists(TransparentColor.Text) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788412)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -300,37 +300,37 @@ Partial Public NotInheritable Class DataEntryForm3
             Dim i As Integer
             Dim line As String
             Dim j As Integer
-            Dim firstLine As String = AppHelper.ReadLineAtIndex(xte_FileName.Text, 1, True)
+            Dim firstLine As String = AppHelper.ReadLineAtIndex(TransparentColor.Text, 1, True)
             ' CChar keeps only the first character of the separator box, so the separator is
             ' always a single character.
-            _splitParts = firstLine.Split(CChar(xte_Separator.Text))
+            _splitParts = firstLine.Split(CChar(TextEdit3.Text))
             Dim columnCount As Integer = _splitParts.Length
             For i = 0 To _splitParts.Length - 1
                 ' Column names are a translated prefix plus a 1-based position, so the third
                 ' field's column ends in "3".
                 DataAccess.AddStringColumn(tmpDt, TranslationModule.Translate(CallerVerifier.GetString2(-1143322432)) & CallerVerifier.GetString2(-1144118488) & (i + 1).ToString(), True, 0, String.Empty, String.Empty, -1)
             Next
-            If AppHelper.IsFileAccessible(xte_FileName.Text) Then
+            If AppHelper.IsFileAccessible(TransparentColor.Text) Then
                 ' Decodes with code page 1253 unless the file starts with a byte order mark, which
                 ' this StreamReader constructor honours instead.
-                Dim sr As New IO.StreamReader(xte_FileName.Text, System.Text.Encoding.GetEncoding(1253))
-                pbr_percentDone.Properties.Step = 1
-                pbr_percentDone.Properties.PercentView = False
+                Dim sr As New IO.StreamReader(TransparentColor.Text, System.Text.Encoding.GetEncoding(1253))
+                ProgressBar1.Properties.Step = 1
+                ProgressBar1.Properties.PercentView = False
                 ' CInt throws if the line-count box is not numeric, and the outer Catch then
                 ' aborts the whole import.
-                pbr_percentDone.Properties.Maximum = CInt(xte_LineCount.EditValue)
-                pbr_percentDone.Properties.Minimum = 0
-                pbr_percentDone.EditValue = 0
+                ProgressBar1.Properties.Maximum = CInt(NumericUpDown31.EditValue)
+                ProgressBar1.Properties.Minimum = 0
+                ProgressBar1.EditValue = 0
                 ' The stream starts at the beginning of the file, so the first line is read again
                 ' here and also becomes a row.
                 Do Until sr.EndOfStream
                     line = sr.ReadLine
                     ' Steps once per physical line, including empty lines that add no row, so
                     ' progress tracks lines read rather than rows added.
-                    pbr_percentDone.PerformStep()
-                    pbr_percentDone.Refresh()
+                    ProgressBar1.PerformStep()
+                    ProgressBar1.Refresh()
                     If line.Length > 0 Then
-                        _splitParts = line.Split(CChar(xte_Separator.Text))
+                        _splitParts = line.Split(CChar(TextEdit3.Text))
                         If Not TextUtil.IsEmpty(_splitParts) Then
                             tmpRow = tmpDt.NewRow
                             For j = 0 To _splitParts.Length - 1
@@ -461,12 +461,12 @@ Partial Public NotInheritable Class DataEntryForm3
     Private Sub ResetViewClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Rebinds the history grid rather than the import grid.
         GridHelper.BindNoteColumn(HistoryGrid, HistoryView, False)
-        xtc_AutoHide.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
+        Label108.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
     End Sub
 
     Private Sub ExportGridToFileClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Exports the history view, using the same progress bar and label that the import uses.
-        GridHelper.ExportGridToFile(HistoryView, pbr_percentDone, lbl_Progress, False, String.Empty, False)
+        GridHelper.ExportGridToFile(HistoryView, ProgressBar1, Label110, False, String.Empty, False)
     End Sub
 #End Region
 

@@ -25,7 +25,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents HistoryGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents HistoryView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GridMenu As ContextMenuStrip
-    Friend WithEvents ExportMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents ExportSeparator As ToolStripSeparator
     Friend WithEvents PrintMenuItem As ToolStripMenuItem
     Friend WithEvents RefreshMenuItem As ToolStripMenuItem
@@ -39,6 +39,46 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents ViewMenuItem As ToolStripMenuItem
     Friend WithEvents TotalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RateBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label106 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton82 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OpenFileDialog5 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label45_3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit1_6_3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateTimePicker1_4 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents SimpleButton11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit4_5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel29 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NumericUpDown9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NumericUpDown33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label1_52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
     Private _requiredBoxes As List(Of System.Windows.Forms.Control)
 
     Private Sub ItemsGridKeyDown(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -13,10 +13,10 @@ Partial Public NotInheritable Class DataGridForm3
 
     Friend WithEvents MenuItem01 As ToolStripMenuItem
     Friend WithEvents MenuItem02 As ToolStripMenuItem
-    Friend WithEvents MenuItem03 As ToolStripMenuItem
+    Friend WithEvents MenuItem35 As ToolStripMenuItem
     Friend WithEvents MenuItem04 As ToolStripMenuItem
     Friend WithEvents Separator01 As ToolStripSeparator
-    Friend WithEvents MenuItem05 As ToolStripMenuItem
+    Friend WithEvents MenuItem36 As ToolStripMenuItem
     Friend WithEvents MenuItem06 As ToolStripMenuItem
     Friend WithEvents MenuItem07 As ToolStripMenuItem
     Friend WithEvents MenuItem08 As ToolStripMenuItem
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class DataGridForm3
     Friend WithEvents MenuItem23 As ToolStripMenuItem
     Friend WithEvents Separator10 As ToolStripSeparator
     Friend WithEvents MenuItem24 As ToolStripMenuItem
-    Friend WithEvents MenuItem25 As ToolStripMenuItem
+    Friend WithEvents MenuItem37 As ToolStripMenuItem
     Friend WithEvents MenuItem26 As ToolStripMenuItem
     Friend WithEvents MenuItem27 As ToolStripMenuItem
     Friend WithEvents Separator11 As ToolStripSeparator

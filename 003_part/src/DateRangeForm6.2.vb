@@ -7,7 +7,6 @@ Imports System.Web
 Partial Public NotInheritable Class DateRangeForm6
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _printButton As DevExpress.XtraEditors.SimpleButton
 
     Private Sub LoadForm(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

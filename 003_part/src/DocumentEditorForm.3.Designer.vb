@@ -50,9 +50,9 @@ Partial NotInheritable Class DocumentEditorForm
     Friend WithEvents toggleBandedColumnsItem As DevExpress.XtraRichEdit.UI.ToggleBandedColumnsItem
     Friend WithEvents galleryChangeTableStyleItem As DevExpress.XtraRichEdit.UI.GalleryChangeTableStyleItem
     Friend WithEvents changeTableBorderLineStyleItem As DevExpress.XtraRichEdit.UI.ChangeTableBorderLineStyleItem
-    Friend WithEvents borderLineStyleRepository As DevExpress.XtraRichEdit.Forms.Design.RepositoryItemBorderLineStyle
+    Friend WithEvents RepositoryItemBorderLineStyle As DevExpress.XtraRichEdit.Forms.Design.RepositoryItemBorderLineStyle
     Friend WithEvents changeTableBorderLineWeightItem As DevExpress.XtraRichEdit.UI.ChangeTableBorderLineWeightItem
-    Friend WithEvents borderLineWeightRepository As DevExpress.XtraRichEdit.Forms.Design.RepositoryItemBorderLineWeight
+    Friend WithEvents RepositoryItemBorderLineWeight As DevExpress.XtraRichEdit.Forms.Design.RepositoryItemBorderLineWeight
     Friend WithEvents changeTableBorderColorItem As DevExpress.XtraRichEdit.UI.ChangeTableBorderColorItem
     Friend WithEvents changeTableBordersItem As DevExpress.XtraRichEdit.UI.ChangeTableBordersItem
     Friend WithEvents toggleTableCellsBottomBorderItem As DevExpress.XtraRichEdit.UI.ToggleTableCellsBottomBorderItem

@@ -48,13 +48,13 @@ Partial Public NotInheritable Class DocumentEditorForm
     Friend WithEvents documentViewsRibbonPageGroup As DevExpress.XtraRichEdit.UI.DocumentViewsRibbonPageGroup
     Friend WithEvents showRibbonPageGroup As DevExpress.XtraRichEdit.UI.ShowRibbonPageGroup
     Friend WithEvents zoomRibbonPageGroup As DevExpress.XtraRichEdit.UI.ZoomRibbonPageGroup
-    Friend WithEvents webTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents webBrowser As System.Windows.Forms.WebBrowser
+    Friend WithEvents ContentTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PreviewBrowser As System.Windows.Forms.WebBrowser
     Friend WithEvents notesMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents firstActionButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents secondActionButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents thirdActionButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents fourthActionButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SubmitButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
     ''' Any exception while closing is swallowed, so closing the window never fails. Slot 74 is
@@ -86,9 +86,9 @@ Partial Public NotInheritable Class DocumentEditorForm
             ' In search mode the first two buttons are disabled, the third is shown, and the
             ' secondary form opens at once with no sender or arguments.
             If Me._isSearchActive Then
-                Me.firstActionButton.Enabled = False
-                Me.secondActionButton.Enabled = False
-                Me.thirdActionButton.Visible = True
+                Me.SubmitButton.Enabled = False
+                Me.CancelButton.Enabled = False
+                Me.RefreshButton.Visible = True
                 Me.OpenSecondaryForm(Nothing, Nothing)
 
             End If
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class DocumentEditorForm
     ''' is given to the browser as the page's HTML source.
     ''' </summary>
     Private Sub OnMemoValidated(aa As Object, [as] As System.EventArgs) Handles notesMemo.Validated
-        Me.webBrowser.DocumentText = Me.notesMemo.Text
+        Me.PreviewBrowser.DocumentText = Me.notesMemo.Text
 
     End Sub
 

@@ -206,7 +206,7 @@ Partial Public NotInheritable Class DocumentEditorForm
         Me.SecondTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.PreviewBrowser = New System.Windows.Forms.WebBrowser()
         Me.ContentTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.MemoEdit = New DevExpress.XtraEditors.MemoEdit()
+        Me.notesMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.RichEditBarController = New DevExpress.XtraRichEdit.UI.RichEditBarController(Me._components)
         Me.SubmitButton = New DevExpress.XtraEditors.SimpleButton()
         Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class DocumentEditorForm
         CType(Me.RepositoryItemBorderLineWeight, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SecondTabPage.SuspendLayout()
         Me.ContentTabPage.SuspendLayout()
-        CType(Me.MemoEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.notesMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RichEditBarController, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -1402,7 +1402,7 @@ Partial Public NotInheritable Class DocumentEditorForm
         '
         'ContentTabPage
         '
-        Me.ContentTabPage.Controls.Add(Me.MemoEdit)
+        Me.ContentTabPage.Controls.Add(Me.notesMemo)
         Me.ContentTabPage.ImageOptions.Image = ImageResources.GetBitmap22()
         Me.ContentTabPage.Name = "Page2"
         Me.ContentTabPage.Size = New System.Drawing.Size(896, 472)
@@ -1410,11 +1410,11 @@ Partial Public NotInheritable Class DocumentEditorForm
         '
         'MemoEdit
         '
-        Me.MemoEdit.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MemoEdit.Location = New System.Drawing.Point(0, 0)
-        Me.MemoEdit.Name = "MemoEdit1"
-        Me.MemoEdit.Size = New System.Drawing.Size(896, 472)
-        Me.MemoEdit.TabIndex = 1
+        Me.notesMemo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.notesMemo.Location = New System.Drawing.Point(0, 0)
+        Me.notesMemo.Name = "MemoEdit1"
+        Me.notesMemo.Size = New System.Drawing.Size(896, 472)
+        Me.notesMemo.TabIndex = 1
         '
         'RichEditBarController
         '
@@ -1629,7 +1629,7 @@ Partial Public NotInheritable Class DocumentEditorForm
         CType(Me.RepositoryItemBorderLineWeight, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SecondTabPage.ResumeLayout(False)
         Me.ContentTabPage.ResumeLayout(False)
-        CType(Me.MemoEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.notesMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RichEditBarController, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -2,15 +2,15 @@ Partial Public NotInheritable Class EntryEditForm7
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents filterEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents LookupGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents DescriptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SeparatorTop As DevExpress.XtraEditors.SeparatorControl
-    Friend WithEvents SeparatorMiddle As DevExpress.XtraEditors.SeparatorControl
-    Friend WithEvents SeparatorBottom As DevExpress.XtraEditors.SeparatorControl
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SortLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GetLookupGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DescriptionLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSeparatorTop As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents GetSeparatorMiddle As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents GetSeparatorBottom As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents NotesLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSortLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CheckEdit16 As DevExpress.XtraEditors.CheckEdit
     Private _lookupQuery As String
 
     ''' <summary>
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class EntryEditForm7
             AppHelper.SaveCheckRegistryValue(CheckEdit7, CallerVerifier.GetString2(-1144341854))
             AppHelper.SaveCheckRegistryValue(CheckEdit6, CallerVerifier.GetString2(-1144341834))
             AppHelper.SaveCheckRegistryValue(DetailsCheckEdit, CallerVerifier.GetString2(-1144341861))
-            AppHelper.SaveCheckRegistryValue(EnableCheck, CallerVerifier.GetString2(-1144341906))
+            AppHelper.SaveCheckRegistryValue(CheckEdit16, CallerVerifier.GetString2(-1144341906))
             AppHelper.SaveMemoRegistryValue(MemoEdit1, CallerVerifier.GetString2(-1144341937))
             AppHelper.SaveMemoRegistryValue(MemoEdit2, CallerVerifier.GetString2(-1144341922))
             ' This value is written to SettingsKey directly as a String. HandleFormLoad reads the
@@ -100,13 +100,13 @@ Partial Public NotInheritable Class EntryEditForm7
             ' receives it as its query.
             SearchLookUpEdit1.Tag = CallerVerifier.GetString2(-1144341691) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144254220)
             SearchLookUpEdit2.Tag = SearchLookUpEdit1.Tag
-            SearchLookUp.Tag = SearchLookUpEdit1.Tag
+            GetSearchLookUp.Tag = SearchLookUpEdit1.Tag
             SearchLookUpEdit59.Tag = SearchLookUpEdit1.Tag
             SearchLookUpEdit6.Tag = SearchLookUpEdit1.Tag
             SearchLookUpEdit45.Tag = SearchLookUpEdit1.Tag
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit1, SearchLookUpEdit1.Properties.View, SearchLookUpEdit1.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit2, SearchLookUpEdit2.Properties.View, SearchLookUpEdit2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
-            GridHelper.BindSearchLookUpFromDatabase(SearchLookUp, SearchLookUpEdit2.Properties.View, SearchLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUp, SearchLookUpEdit2.Properties.View, GetSearchLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit59, SearchLookUpEdit2.Properties.View, SearchLookUpEdit59.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit6, SearchLookUpEdit6.Properties.View, SearchLookUpEdit6.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit45, SearchLookUpEdit6.Properties.View, SearchLookUpEdit45.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
@@ -126,9 +126,9 @@ Partial Public NotInheritable Class EntryEditForm7
             End If
             ' Both controls share this query, and the field keeps it after loading.
             LinkedLookUpEdit.Tag = _lookupQuery
-            SortLookUp.Tag = _lookupQuery
+            GetSortLookUp.Tag = _lookupQuery
             GridHelper.BindLookUpFromFile(LinkedLookUpEdit, LinkedLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
-            GridHelper.BindLookUpFromFile(SortLookUp, SortLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(GetSortLookUp, GetSortLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
 
             ' LookUpEdit1 is restored before LoadCustomerDetails runs, so the details reflect the
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class EntryEditForm7
             GridHelper.LoadCheckEditValue(CheckEdit7, CallerVerifier.GetString2(-1144341854))
             GridHelper.LoadCheckEditValue(DetailsCheckEdit, CallerVerifier.GetString2(-1144341861))
             GridHelper.LoadCheckEditValue(CheckEdit6, CallerVerifier.GetString2(-1144341834))
-            GridHelper.LoadCheckEditValue(EnableCheck, CallerVerifier.GetString2(-1144341906))
+            GridHelper.LoadCheckEditValue(CheckEdit16, CallerVerifier.GetString2(-1144341906))
 
 
             ' Saved memo text is applied only when the memo is still empty and something was

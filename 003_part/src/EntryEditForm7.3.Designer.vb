@@ -1,7 +1,7 @@
 Partial NotInheritable Class EntryEditForm7
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents CaptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CaptionLabel1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
@@ -14,10 +14,10 @@ Partial NotInheritable Class EntryEditForm7
     Friend WithEvents GetTextEdit10 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetLabel11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents InfoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarcodePrintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetPictureEdit14 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SecondPictureEdit As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents EnableCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PictureEdit15 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents GetEnableCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents GetLabel17 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel19 As DevExpress.XtraEditors.LabelControl
@@ -26,8 +26,8 @@ Partial NotInheritable Class EntryEditForm7
     Friend WithEvents GetLabel22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetErrorProvider23 As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
     Friend WithEvents GetLabel24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents dimensionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents dimensionEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetStatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CodeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetLabel27 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetTextEdit28 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetLabel29 As DevExpress.XtraEditors.LabelControl
@@ -36,16 +36,16 @@ Partial NotInheritable Class EntryEditForm7
     Friend WithEvents GetWinLabel32 As Label
     Friend WithEvents GetLookUpEdit33 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents GetLabel34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SecondaryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PercentLabel1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel36 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel37 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents maxStockLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NameHeaderLabel1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetTextEdit40 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetSimpleButton41 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GetTextEdit42 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetLabel43 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ReorderEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit44 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetSearchLookUpEdit45 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents GetGridView46 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GetLabel47 As DevExpress.XtraEditors.LabelControl
@@ -53,7 +53,7 @@ Partial NotInheritable Class EntryEditForm7
     Friend WithEvents GetLabel49 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel50 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel51 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents extraLabelFour As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PercentLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel53 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetTextEdit54 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetSimpleButton55 As DevExpress.XtraEditors.SimpleButton
@@ -68,7 +68,7 @@ Partial NotInheritable Class EntryEditForm7
     Friend WithEvents GetLabel64 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel65 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLabel66 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents levelEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit67 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetSimpleButton68 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GetTextEdit69 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetLabel70 As DevExpress.XtraEditors.LabelControl

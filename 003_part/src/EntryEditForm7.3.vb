@@ -49,8 +49,8 @@ Partial Public NotInheritable Class EntryEditForm7
             Dim LastDocIn As Integer = 0
             Dim SQLCount As String
 
-            StatusLabel.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144101411))
-            StatusLabel.Visible = False
+            NotesLabel1.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144101411))
+            NotesLabel1.Visible = False
 
             Selected.Clear() : SelectedText = String.Empty
 
@@ -390,7 +390,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
                             SelectedText = GridHelper.JoinIntegerList(Selected, CallerVerifier.GetString2(-1144066343), True)
 
-                            StatusLabel.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144101411)) & CallerVerifier.GetString2(-1144118488) & Selected.Count.ToString : StatusLabel.Visible = True
+                            NotesLabel1.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144101411)) & CallerVerifier.GetString2(-1144118488) & Selected.Count.ToString : NotesLabel1.Visible = True
 
                             GridHelper.ShowWarningNotice(String.Empty)
 
@@ -763,7 +763,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
                             SelectedText = GridHelper.JoinIntegerList(Selected, CallerVerifier.GetString2(-1144066343), True)
 
-                            StatusLabel.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144101411)) & CallerVerifier.GetString2(-1144118488) & Selected.Count.ToString : StatusLabel.Visible = True
+                            NotesLabel1.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144101411)) & CallerVerifier.GetString2(-1144118488) & Selected.Count.ToString : NotesLabel1.Visible = True
 
                             GridHelper.ShowWarningNotice(String.Empty)
 

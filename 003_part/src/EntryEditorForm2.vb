@@ -134,7 +134,6 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private RepositorySearchLookUp1 As RepositoryItemSearchLookUpEdit
 
     Private Text19 As String
-    Private Flag7 As Boolean
     ''' <summary>
     ''' BaseCaption is Public and starts as Nothing. Joining it with &amp; gives the same result as
     ''' joining an empty string, because &amp; treats a Nothing string as empty. Calling a String

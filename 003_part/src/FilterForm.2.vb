@@ -249,7 +249,7 @@ Partial Public NotInheritable Class FilterForm
             EndDateEdit.EditValue = DBNull.Value
             PriceEdit.EditValue = 0.0
 
-            NameEdit.Text = String.Empty
+            NumberEdit.Text = String.Empty
             TitleEdit.Text = String.Empty
             CodeTextEdit.Text = String.Empty
 

@@ -7,74 +7,8 @@ Partial Public NotInheritable Class FilterForm
     ''' </summary>
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
-    Friend WithEvents _topBar As DevExpress.XtraBars.Bar
-    Friend WithEvents ExportItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents PreviewItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents CloseItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents SecondBar As DevExpress.XtraBars.Bar
-    Friend WithEvents ToggleItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ResetItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ActiveCheckRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents RightDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents StatusLabel As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents SelectionCheckRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents CountStatus As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents TimeStatus As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents InfoStatus As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents AddItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents EditItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents DeleteItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents SearchTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents FilterTabs As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents FilterTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents NameEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents CategoryLookUp3 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents CategoryLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CriteriaGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents NotesMemo2 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents NameLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateFromLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateToLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AmountEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents StatusLookUp2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents TypeLookUp2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CustomerLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents CustomerGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents CustomerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AddCustomerButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents EditCustomerButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents RemoveCustomerButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ProductLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents ProductLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents StartDateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents StartDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents EndDateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents EndDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CodeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CodeEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SearchButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents RegionLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OkItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents IncludeArchivedCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents HelpItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ViewSubMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ZoomItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolsSubMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents SettingsItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NumberEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EighthButton As DevExpress.XtraEditors.SimpleButton
 
     Private _isNewRecord As Boolean
     ''' <summary>

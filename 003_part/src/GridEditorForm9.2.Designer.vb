@@ -1,7 +1,7 @@
 Partial NotInheritable Class GridEditorForm9
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents MainBarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents ToolBar As DevExpress.XtraBars.Bar
     Friend WithEvents StatusBar As DevExpress.XtraBars.Bar
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
@@ -20,7 +20,7 @@ Partial NotInheritable Class GridEditorForm9
     Friend WithEvents DataGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents DataGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GridPrintItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ReloadItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents GridContextMenu As ContextMenuStrip
     Friend WithEvents FileMenuItem As ToolStripMenuItem
     Friend WithEvents FileNewMenuItem As ToolStripMenuItem
@@ -36,11 +36,11 @@ Partial NotInheritable Class GridEditorForm9
     Friend WithEvents ViewToolbarMenuItem As ToolStripMenuItem
     Friend WithEvents ViewFilterMenuItem As ToolStripMenuItem
     Friend WithEvents ViewSortMenuItem As ToolStripMenuItem
-    Friend WithEvents AutoWidthItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents ThirdRecordMenuItem As ToolStripMenuItem
+    Friend WithEvents ShowFilterItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ViewColumnsMenuItem As ToolStripMenuItem
     Friend WithEvents ViewGroupMenuItem As ToolStripMenuItem
     Friend WithEvents ViewSummaryMenuItem As ToolStripMenuItem
-    Friend WithEvents ResetFlagsMenuItem As ToolStripMenuItem
+    Friend WithEvents printMenuItem As ToolStripMenuItem
     Friend WithEvents ViewPreviewMenuItem As ToolStripMenuItem
     Friend WithEvents ViewAutoFilterMenuItem As ToolStripMenuItem
     Friend WithEvents ExportCsvItem As DevExpress.XtraBars.BarButtonItem

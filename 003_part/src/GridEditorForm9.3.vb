@@ -101,7 +101,7 @@ Partial Public NotInheritable Class GridEditorForm9
             ToggleFindPanel(Nothing, Nothing)
             ShowGridItem.Checked = True
             ToggleAutoFilterRow(Nothing, Nothing)
-            AutoWidthItem.Checked = False
+            ShowFilterItem.Checked = False
             ToggleAutoColumnWidth(Nothing, Nothing)
 
             ConfigureRepositoryItems()
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class GridEditorForm9
             Exit Sub
 
         Finally
-            TranslationModule.TranslateForm(Me, MainBarManager, Nothing)
+            TranslationModule.TranslateForm(Me, BarManager1, Nothing)
 
         End Try
     End Sub

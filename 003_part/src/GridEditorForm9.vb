@@ -9,62 +9,10 @@ Partial Public NotInheritable Class GridEditorForm9
     'Requerido por el Diseñador de Windows Forms
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
-    Friend WithEvents _mainBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _statusBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _bottomDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _rightDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _showIdItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _showFlagItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _searchItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _refreshItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _groupItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _statusCaptionItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _statusCountItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _statusSelectionItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _statusFilterItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _gridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _exportItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _printItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _gridContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _contextCopyMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _contextFilterMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _contextSortMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _contextSeparatorOne As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _contextResetItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _contextSeparatorTwo As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _clearFilterItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _applyFilterItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _columnShowMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnHideMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnWidthMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnFreezeMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnGroupMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnSummaryMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _autoWidthItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _sortAscMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _sortDescMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _sortClearMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _filterEqualMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _filterContainsMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _filterRangeMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _copyValueItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _copyRowItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _pageSizeEditItem As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents _pageSizeRepository As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Friend WithEvents _recordCountItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _multiSelectItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _selectAllMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _deselectAllItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _selectRangeMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _selectInvertMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _selectNoneMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _selectSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _selectedOnlyMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _selectedClearMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ViewDetailsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents closeMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Private _dataContext As PaymentGateway2.AccountingSummary
     Private _lookUpEdit As LookUpEdit
@@ -140,10 +88,10 @@ Partial Public NotInheritable Class GridEditorForm9
         _displayField = displayField
         ' The bar items are created by InitializeComponent, so this must stay below that call.
         ' Never hides the toggle entirely rather than just unchecking it.
-        If showId Then _showIdItem.Visibility = BarItemVisibility.Always Else _showIdItem.Visibility = BarItemVisibility.Never
+        If showId Then ShowToolbarItem.Visibility = BarItemVisibility.Always Else ShowToolbarItem.Visibility = BarItemVisibility.Never
         ' This works the same way as the Id toggle. A hidden item cannot be clicked, although its
         ' checked state is still kept.
-        If showFlag Then _showFlagItem.Visibility = BarItemVisibility.Always Else _showFlagItem.Visibility = BarItemVisibility.Never
+        If showFlag Then ShowStatusBarItem.Visibility = BarItemVisibility.Always Else ShowStatusBarItem.Visibility = BarItemVisibility.Never
     End Sub
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.

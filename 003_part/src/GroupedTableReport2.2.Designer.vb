@@ -7,18 +7,18 @@ Partial NotInheritable Class GroupedTableReport2
     Friend WithEvents HeaderBand As DevExpress.XtraReports.UI.ReportHeaderBand
     Friend WithEvents FooterBand As DevExpress.XtraReports.UI.ReportFooterBand
     Friend WithEvents TitleLabel As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents ReportDateLabel As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GetLabel3 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents NameLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents AmountLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents TotalLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents NoteLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
-    Friend WithEvents _pageInfo As DevExpress.XtraReports.UI.XRPageInfo
+    Friend WithEvents PageInfo As DevExpress.XtraReports.UI.XRPageInfo
     Friend WithEvents CellStyle As DevExpress.XtraReports.UI.XRControlStyle
     Friend WithEvents StartDateParameter As DevExpress.XtraReports.Parameters.Parameter
     Friend WithEvents EndDateParameter As DevExpress.XtraReports.Parameters.Parameter
     Friend WithEvents SubtitleLabel As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _summaryPanel As DevExpress.XtraReports.UI.XRPanel
+    Friend WithEvents HeaderPanel As DevExpress.XtraReports.UI.XRPanel
     Friend WithEvents CaptionLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents ValueLabel1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents ValueLabel2 As DevExpress.XtraReports.UI.XRLabel
@@ -31,7 +31,7 @@ Partial NotInheritable Class GroupedTableReport2
     Friend WithEvents GroupTitleLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents GroupTable As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents GroupHeaderRow As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents GroupHeaderFirstCell As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetFooterCell3 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents GroupHeaderCell2 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents GroupHeaderCell3 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents GroupHeaderLabel As DevExpress.XtraReports.UI.XRLabel
@@ -75,7 +75,7 @@ Partial NotInheritable Class GroupedTableReport2
     Friend WithEvents TotalsRow As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents TotalsCell1 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents TotalsCell2 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents SummaryThirdCell As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetFooterCell4 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents TotalsLine As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents TotalsLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents SummaryTable As DevExpress.XtraReports.UI.XRTable

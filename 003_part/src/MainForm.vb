@@ -7,12 +7,79 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents EnabledCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents GroupLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents DetailsLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AttachmentsLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ResultLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OpenButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OptionCheckSix As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetGroupLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDetailsLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetAttachmentsLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetResultLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetOpenButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents MainTabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents FirstTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FourthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents EleventhLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SeventhTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionCheckFour As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ThirteenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SeventhButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LogoPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents OptionCheckThree As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ThirdButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents OptionCheckTwo As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OptionCheckOne As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents MainProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents GridMenuItemOne As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GridMenuSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GridMenuItemTwo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GridMenuItemThree As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents SecondButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FirstButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SecondTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FirstLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FirstMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents FourthTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TwelfthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FourthMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents FourthLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FifthTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents FourteenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FifthLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents EleventhButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ThirdMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents ThirdTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ThirdLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FirstLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FifthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SummaryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SecondMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents SixthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EighthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PathTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SixthTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents EighteenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FifthMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents NinthLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TenthLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FifthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SixthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionCheckFive As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SixthLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SecondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FifteenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ThirdTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SeventhLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SixteenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SeventeenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FourthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EighthLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FileOpenDialog As System.Windows.Forms.OpenFileDialog
 
     Private _recordId As Integer
     Private _selectedIds As String
@@ -55,12 +122,12 @@ Partial Public NotInheritable Class MainForm
             Me.FirstLookUp.Tag = CallerVerifier.GetString2(-1144900569)
             GridHelper.BindLookUpFromFile(Me.FirstLookUp, Me.FirstLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144023773), String.Empty, False, 12)
             Me.SecondLookUp.Tag = Me.FirstLookUp.Tag : GridHelper.BindLookUpFromFile(Me.SecondLookUp, Me.SecondLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144023773), String.Empty, False, 12)
-            Me.GroupLookup.Tag = CallerVerifier.GetString2(-1142573227) : GridHelper.BindLookUpFromFile(Me.GroupLookup, Me.GroupLookup.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, False, 12)
-            Me.GroupLookup.EditValue = 0
+            Me.GetGroupLookup.Tag = CallerVerifier.GetString2(-1142573227) : GridHelper.BindLookUpFromFile(Me.GetGroupLookup, Me.GetGroupLookup.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, False, 12)
+            Me.GetGroupLookup.EditValue = 0
             DataImporter.LoadConfiguration()
 
             GridHelper.LoadCheckEditValue(Me.OptionCheckThree, CallerVerifier.GetString2(-1142739527))
-            Me.AttachmentsLabel.Visible = InvoiceModels.Status.AD_GroupingDetails
+            Me.GetAttachmentsLabel.Visible = InvoiceModels.Status.AD_GroupingDetails
 
             Me.NinthButton.SuperTip = Me.SecondButton.SuperTip
 
@@ -102,12 +169,12 @@ Partial Public NotInheritable Class MainForm
                 End If : sdr.Close() : sdr = Nothing
             End If
             If _itemCount = 0 Then
-                Me.ResultLabel.Text = CallerVerifier.GetString2(-1142738453) : Me.ResultLabel.ForeColor = Color.Red
+                Me.GetResultLabel.Text = CallerVerifier.GetString2(-1142738453) : Me.GetResultLabel.ForeColor = Color.Red
             Else
-                Me.ResultLabel.Text = String.Format(CallerVerifier.GetString2(-1142738518), _itemCount, Math.Round(_amount, 2, MidpointRounding.AwayFromZero))
-                Me.ResultLabel.ForeColor = Color.Blue
+                Me.GetResultLabel.Text = String.Format(CallerVerifier.GetString2(-1142738518), _itemCount, Math.Round(_amount, 2, MidpointRounding.AwayFromZero))
+                Me.GetResultLabel.ForeColor = Color.Blue
             End If
-            Me.ResultLabel.Visible = True
+            Me.GetResultLabel.Visible = True
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460567) & ex.Message.ToString, 10000)
@@ -304,7 +371,7 @@ Partial Public NotInheritable Class MainForm
         Me.OptionCheckSix.Visible = Me.OptionCheckOne.Checked
     End Sub
 
-    Private Sub HandleOpenSingleClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenButton.Click
+    Private Sub HandleOpenSingleClick(ByVal sender As Object, ByVal e As EventArgs) Handles GetOpenButton.Click
         Try
             If _fileNames.Length = 1 Then
                 FileUtilities.OpenDocument(_fileNames(0), String.Empty, True)

@@ -54,7 +54,7 @@ Partial NotInheritable Class MainForm14
     Friend WithEvents RetryEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PriorityEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TimeoutLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NoteEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox18 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RetryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ColorEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PriorityLabel As DevExpress.XtraEditors.LabelControl

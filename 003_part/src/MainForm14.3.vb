@@ -189,7 +189,7 @@ Partial Public NotInheritable Class MainForm14
                     CallerVerifier.GetString2(-1144325361) + AppHelper.EscapeQuotes(SizeEdit.Text) +
                     CallerVerifier.GetString2(-1144325357) + AppHelper.EscapeQuotes(PathEdit.Text) +
                     CallerVerifier.GetString2(-1144324890) + AppHelper.EscapeQuotes(NameEdit.Text) +
-                    CallerVerifier.GetString2(-1144324919) + AppHelper.EscapeQuotes(NoteEdit.Text) +
+                    CallerVerifier.GetString2(-1144324919) + AppHelper.EscapeQuotes(GetTextBox18.Text) +
                     CallerVerifier.GetString2(-1144101247)
                 If aciklamastr.Length > 0 Then DataAccess.ControlTypeName = DataAccess.ControlTypeName + CallerVerifier.GetString2(-1144066343) + aciklamastr
                 commandyazlist.Add(DataAccess.ControlTypeName)

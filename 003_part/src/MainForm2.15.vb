@@ -395,7 +395,7 @@ NextRow:
 		End Try
 	End Sub
 
-	Private Async Function ConfirmAndSaveAsync(adeTotalQtyCheck As Boolean) As Task(Of Boolean)
+	Private Async Function ConfirmAndSaveAsync2(adeTotalQtyCheck As Boolean) As Task(Of Boolean)
 		Try
 			If ProcessingState.PrimaryRecord.DocumentId = 0 Then
 				MessageBox.Show("No SPB kosong. Cek External No", TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class MainForm3
     Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ThirdCheckBox As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ThirdTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label34 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SecondButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ThirdButton As DevExpress.XtraEditors.SimpleButton
@@ -115,13 +115,13 @@ Partial Public NotInheritable Class MainForm3
                 DiscountPercent = DataAccess.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144336577))
                 ' Decimal.ToString follows the current culture, so a rate of 18.5 shows as "18,5"
                 ' under Turkish settings.
-                Me.Label34.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144099950)) & CallerVerifier.GetString2(-1144118488) & DiscountPercent.ToString & CallerVerifier.GetString2(-1144228239)
+                Me.LabelControl18.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144099950)) & CallerVerifier.GetString2(-1144118488) & DiscountPercent.ToString & CallerVerifier.GetString2(-1144228239)
                 Me.ValueTextBox.EditValue = DataAccess.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144336148))
             Catch ex As Exception
                 ' On any failure above, the rate falls back to 24 and ValueTextBox keeps its
                 ' previous value.
                 DiscountPercent = 24
-                Me.Label34.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144099950)) & CallerVerifier.GetString2(-1144336215)
+                Me.LabelControl18.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144099950)) & CallerVerifier.GetString2(-1144336215)
             End Try
 
             Dim dr As SqlDataReader = DataAccess.ExecuteStoredProcedure(DataAccess.BuildConnectionString(12), CallerVerifier.GetString2(-1144336218), Nothing)

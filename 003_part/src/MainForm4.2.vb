@@ -1,36 +1,6 @@
 Partial Public Class MainForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents contextRefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents exportMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents exportPdfButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents exportExcelButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents exportCsvButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents exportHtmlButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents exportImageButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents deleteItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem16 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents editItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents copyItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents firstPageButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents lastPageButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem26 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem27 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem28 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents helpItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents contextZoomMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextPageMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ValueToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ValueToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents imageEditor As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
-    Friend WithEvents imageEditItem As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents previewEditor As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
-    Friend WithEvents previewCheck As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents contextPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contextThumbnailMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Bounds are saved before the slot is cleared. Any exception is swallowed, so closing

@@ -114,7 +114,7 @@ Partial Public NotInheritable Class MainForm6
         DataImporter.ShowDetailForm(CallerVerifier.GetString2(-1144099316), String.Empty)
     End Sub
 
-    Private Sub OpenBbaDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBbaDialog4(sender As Object, e As ItemClickEventArgs)
         ' Passes Nothing for sender and e, so OpenBbaDialog3 must not read either argument.
         OpenBbaDialog3(Nothing, Nothing)
     End Sub
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class MainForm6
     Private Sub OpenCatalog2(sender As Object, e As ItemClickEventArgs)
         DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1144843591), CallerVerifier.GetString2(-1144609794), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144843591), Nothing, 350, 600, String.Empty, Nothing, 238)
     End Sub
-    Private Sub OpenGridEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridEditor2(sender As Object, e As ItemClickEventArgs)
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -585,7 +585,7 @@ Partial Public NotInheritable Class MainForm6
         FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, False)
     End Sub
 
-    Private Sub OpenPrintPreview2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintPreview3(sender As Object, e As ItemClickEventArgs)
         ' Identical arguments to OpenPrintPreview1, so both menu items behave alike.
         FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), String.Empty, False, False, False, False, False)
     End Sub

@@ -1,49 +1,49 @@
 Partial Public NotInheritable Class MainForm9
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents textExtra16 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textExtra17 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textExtra18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textExtra19 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textExtra20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelExtra01 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textExtra21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelExtra02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textExtra22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelExtra03 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents groupFooter As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents textFooter01 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter01 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter02 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter03 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter03 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter04 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter04 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter05 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter05 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter06 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter06 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter07 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter07 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter08 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter08 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textFooter09 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelFooter09 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents buttonOk As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonCancel As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonApply As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonReset As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonBrowse As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonClear As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonSave As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonLoad As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonAdd As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonRemove As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonHelp As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents buttonClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextBox83 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox84 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SourceBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueBox3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label67 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ValueBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label68 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ValueBox0 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label69 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupBox21 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents InputBox0 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CaptionLabel0 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents InputBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CaptionLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextBox15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CaptionLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextBox17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextBox19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextBox23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextBox24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextBox28 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents InputBox11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookupButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DetailButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FilterButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents HistoryButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ClearButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SelectButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textSearch As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents labelSearch As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CaptionLabel12 As DevExpress.XtraEditors.LabelControl
 
     Private Sub RunConfigurationUpdate(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -182,23 +182,23 @@ Partial Public NotInheritable Class MainForm9
                 FormLauncher.CurrencyCode = textSearch.Text
                 FormLauncher.IsExported = CheckBox42.Checked
 
-                FormLauncher.ProductCode = textFooter02.Text
-                FormLauncher.ProductName = textFooter06.Text
-                FormLauncher.SupplierCode = textFooter01.Text
-                FormLauncher.SupplierName = textFooter03.Text
-                FormLauncher.LocationCode = textFooter04.Text
-                FormLauncher.BatchNumber = textFooter07.Text
-                FormLauncher.WarehouseCode = textFooter05.Text
+                FormLauncher.ProductCode = InputBox1.Text
+                FormLauncher.ProductName = TextBox23.Text
+                FormLauncher.SupplierCode = InputBox0.Text
+                FormLauncher.SupplierName = TextBox15.Text
+                FormLauncher.LocationCode = TextBox17.Text
+                FormLauncher.BatchNumber = TextBox24.Text
+                FormLauncher.WarehouseCode = TextBox19.Text
 
-                FormLauncher.SerialNumber = textFooter09.Text
-                FormLauncher.Remarks = textFooter08.Text
+                FormLauncher.SerialNumber = InputBox11.Text
+                FormLauncher.Remarks = TextBox28.Text
                 ' ItemCodes slots 0 to 19 map to the fields in falling name order. textExtra20 to
                 ' textExtra17 fill 0 to 3, and TextBox85 to TextBox70 fill 4 to 19. Reordering
                 ' these lines moves values between slots.
-                FormLauncher.ItemCodes(0) = textExtra20.Text
-                FormLauncher.ItemCodes(1) = textExtra19.Text
-                FormLauncher.ItemCodes(2) = textExtra18.Text
-                FormLauncher.ItemCodes(3) = textExtra17.Text
+                FormLauncher.ItemCodes(0) = ValueBox2.Text
+                FormLauncher.ItemCodes(1) = ValueBox3.Text
+                FormLauncher.ItemCodes(2) = SourceBox.Text
+                FormLauncher.ItemCodes(3) = TextBox84.Text
 
 
                 FormLauncher.ItemCodes(4) = TextBox85.Text
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class MainForm9
 
     End Sub
 
-    Private Sub OpenDetailDialog(sender As Object, e As EventArgs) Handles buttonCancel.Click
+    Private Sub OpenDetailDialog(sender As Object, e As EventArgs) Handles DetailButton.Click
         Try
 
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -267,15 +267,15 @@ Partial Public NotInheritable Class MainForm9
     End Sub
 
 
-    Private Sub OpenLookup(sender As Object, e As EventArgs) Handles buttonOk.Click
+    Private Sub OpenLookup(sender As Object, e As EventArgs) Handles LookupButton.Click
 
         ' The text of textFooter07 is used both in the lookup caption and as the value passed in.
         ' Unlike the other buttons, no wait form is shown here.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142040678)) & CallerVerifier.GetString2(-1141931861) & textFooter07.Text, CallerVerifier.GetString2(-1144447147), CallerVerifier.GetString2(-1144101327), textFooter07.Text, Nothing, 350, 600, String.Empty, Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142040678)) & CallerVerifier.GetString2(-1141931861) & TextBox24.Text, CallerVerifier.GetString2(-1144447147), CallerVerifier.GetString2(-1144101327), TextBox24.Text, Nothing, 350, 600, String.Empty, Nothing, 70)
 
     End Sub
 
-    Private Sub OpenFilterDialog(sender As Object, e As EventArgs) Handles buttonReset.Click
+    Private Sub OpenFilterDialog(sender As Object, e As EventArgs) Handles FilterButton.Click
 
         Try
 
@@ -294,7 +294,7 @@ Partial Public NotInheritable Class MainForm9
         End Try
     End Sub
 
-    Private Sub OpenGridDialog(sender As Object, e As EventArgs) Handles buttonApply.Click
+    Private Sub OpenGridDialog(sender As Object, e As EventArgs) Handles GridButton.Click
         Try
 
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class MainForm9
 
     End Sub
 
-    Private Sub OpenHistoryDialog(sender As Object, e As EventArgs) Handles buttonSave.Click
+    Private Sub OpenHistoryDialog(sender As Object, e As EventArgs) Handles HistoryButton.Click
         Try
 
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)

@@ -5,48 +5,6 @@ Partial Public NotInheritable Class MainForm9
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _textExtra17 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textExtra18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textExtra19 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textExtra20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelExtra01 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textExtra21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelExtra02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textExtra22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelExtra03 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupFooter As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _textFooter01 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter01 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter02 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter03 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter03 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter04 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter04 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter05 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter05 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter06 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter06 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter07 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter07 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter08 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter08 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textFooter09 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFooter09 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _buttonOk As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonCancel As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonApply As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonReset As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonBrowse As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonClear As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonSave As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonLoad As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonAdd As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonRemove As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonHelp As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonClose As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textSearch As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelSearch As DevExpress.XtraEditors.LabelControl
 
     ''' <summary>
     ''' Field initializers run inside the constructor after the base form is built but before

@@ -12,7 +12,7 @@ Partial NotInheritable Class MainGridForm
     Friend WithEvents OpenItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SaveItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ShowGridCheck As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents ShowStatusCheck As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ShowFooterCheck As DevExpress.XtraBars.BarCheckItem
     Friend WithEvents StatusItem As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents SecondBar As DevExpress.XtraBars.Bar
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
@@ -31,12 +31,12 @@ Partial NotInheritable Class MainGridForm
     Friend WithEvents FilterComboBox As RepositoryItemComboBox
     Friend WithEvents ClearItem As BarButtonItem
     Friend WithEvents FileMenu As BarSubItem
-    Friend WithEvents MultiSelectCheck As BarCheckItem
+    Friend WithEvents ExtraCheck As BarCheckItem
     Friend WithEvents ViewMenu As BarSubItem
     Friend WithEvents CollapseGroupsItem As BarButtonItem
     Friend WithEvents AboutItem As BarButtonItem
     Friend WithEvents LockCheck As BarCheckItem
-    Friend WithEvents AutoWidthCheck As BarCheckItem
+    Friend WithEvents PreviewCheck As BarCheckItem
     Friend WithEvents FooterCheck As BarCheckItem
     Friend WithEvents RowContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -7,9 +7,9 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class MainGridForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents FirstMenuItem As ToolStripMenuItem
+    Friend WithEvents GetMenuItem9 As ToolStripMenuItem
     Friend WithEvents SecondMenuItem As ToolStripMenuItem
-    Friend WithEvents ThirdMenuItem As ToolStripMenuItem
+    Friend WithEvents GetMenuItem10 As ToolStripMenuItem
     Friend WithEvents FourthMenuItem As ToolStripMenuItem
     Friend WithEvents FifthMenuItem As ToolStripMenuItem
     Friend WithEvents SixthMenuItem As ToolStripMenuItem

@@ -1,62 +1,62 @@
 Partial Class MainGridForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents BarButton1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButton2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents BarButton3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButton4 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButton5 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Friend WithEvents BarButton6 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetBarButton6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents GetBarButton3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButton5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ViewItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetMenuItem21 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Separator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem33 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BarEdit1 As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents ProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
-    Friend WithEvents MenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetBarEdit1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents GetProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Friend WithEvents GetMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem20 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem17 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Separator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItem18 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem19 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem32 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem23 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Separator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem24 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem25 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItem26 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem27 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem28 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SplitContainer1 As DevExpress.XtraGrid.GridSplitContainer
-    Friend WithEvents MenuItem30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator9 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItem31 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem32 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem33 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Separator10 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents MenuItem34 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem35 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem36 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSplitContainer1 As DevExpress.XtraGrid.GridSplitContainer
+    Friend WithEvents GetMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GetMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem8 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -37,7 +37,7 @@ Partial Class MainGridForm
         Me.GetBarButton4 = New DevExpress.XtraBars.BarButtonItem()
         Me.GetBarButton5 = New DevExpress.XtraBars.BarButtonItem()
         Me.SaveItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.ViewCheck = New DevExpress.XtraBars.BarCheckItem()
+        Me.FooterCheck = New DevExpress.XtraBars.BarCheckItem()
         Me.ShowGridCheck = New DevExpress.XtraBars.BarCheckItem()
         Me.ShowFooterCheck = New DevExpress.XtraBars.BarCheckItem()
         Me.PrintItem = New DevExpress.XtraBars.BarButtonItem()
@@ -151,7 +151,7 @@ Partial Class MainGridForm
         Me.MainBarManager.DockControls.Add(Me.RightDock)
         Me.MainBarManager.DockControls.Add(Me.BottomDock)
         Me.MainBarManager.Form = Me
-        Me.MainBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ToggleCheck, Me.ShowGridCheck, Me.OpenItem, Me.SaveItem, Me.ShowFooterCheck, Me.StatusItem, Me.ExportItem, Me.ToggleFilterCheck, Me.PrintItem, Me.FilterEditItem, Me.ClearItem, Me.FileMenu, Me.ViewCheck, Me.LockCheck, Me.ViewMenu, Me.ViewItem, Me.AboutItem, Me.ExtraCheck, Me.PreviewCheck, Me.EditMenu, Me.UndoItem, Me.RedoItem, Me.SearchEditItem, Me.ZoomItem, Me.FitItem, Me.ResetItem, Me.NoteItem, Me.GetBarButton2, Me.GetBarSubItem1, Me.GetBarButton3, Me.GetBarButton4, Me.GetBarButton5, Me.GetBarButton6, Me.GetBarEdit1})
+        Me.MainBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ToggleCheck, Me.ShowGridCheck, Me.OpenItem, Me.SaveItem, Me.ShowFooterCheck, Me.StatusItem, Me.ExportItem, Me.ToggleFilterCheck, Me.PrintItem, Me.FilterEditItem, Me.ClearItem, Me.FileMenu, Me.FooterCheck, Me.LockCheck, Me.ViewMenu, Me.ViewItem, Me.AboutItem, Me.ExtraCheck, Me.PreviewCheck, Me.EditMenu, Me.UndoItem, Me.RedoItem, Me.SearchEditItem, Me.ZoomItem, Me.FitItem, Me.ResetItem, Me.NoteItem, Me.GetBarButton2, Me.GetBarSubItem1, Me.GetBarButton3, Me.GetBarButton4, Me.GetBarButton5, Me.GetBarButton6, Me.GetBarEdit1})
         Me.MainBarManager.MainMenu = Me.TopBar
         Me.MainBarManager.MaxItemId = 50
         Me.MainBarManager.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.FilterComboBox, Me.SearchTextEdit, Me.GetComboBox1, Me.GetProgressBar1})
@@ -304,7 +304,7 @@ Partial Class MainGridForm
         Me.ThirdBar.DockRow = 1
         Me.ThirdBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
         Me.ThirdBar.FloatLocation = New System.Drawing.Point(869, 150)
-        Me.ThirdBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.EditMenu), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ViewCheck, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowGridCheck, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowFooterCheck), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleFilterCheck), New DevExpress.XtraBars.LinkPersistInfo(Me.ExportItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ExtraCheck), New DevExpress.XtraBars.LinkPersistInfo(Me.PreviewCheck)})
+        Me.ThirdBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.EditMenu), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.FooterCheck, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowGridCheck, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowFooterCheck), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleFilterCheck), New DevExpress.XtraBars.LinkPersistInfo(Me.ExportItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ExtraCheck), New DevExpress.XtraBars.LinkPersistInfo(Me.PreviewCheck)})
         Me.ThirdBar.Text = CallerVerifier.GetString2(-1144292212)
         '
         'EditMenu
@@ -415,13 +415,13 @@ Partial Class MainGridForm
         '
         'ViewCheck
         '
-        Me.ViewCheck.BindableChecked = True
-        Me.ViewCheck.Caption = CallerVerifier.GetString2(-1144292194)
-        Me.ViewCheck.Checked = True
-        Me.ViewCheck.Id = 21
-        Me.ViewCheck.ImageOptions.Image = ImageResources.GetBitmap021()
-        Me.ViewCheck.Name = CallerVerifier.GetString2(-1144292253)
-        Me.ViewCheck.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.FooterCheck.BindableChecked = True
+        Me.FooterCheck.Caption = CallerVerifier.GetString2(-1144292194)
+        Me.FooterCheck.Checked = True
+        Me.FooterCheck.Id = 21
+        Me.FooterCheck.ImageOptions.Image = ImageResources.GetBitmap021()
+        Me.FooterCheck.Name = CallerVerifier.GetString2(-1144292253)
+        Me.FooterCheck.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
         'ShowGridCheck
         '

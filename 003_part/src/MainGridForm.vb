@@ -10,119 +10,6 @@ Partial Public NotInheritable Class MainGridForm
     ''' </summary>
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
-    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents _newItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _openItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _showToolbarCheck As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _showStatusCheck As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _statusStaticItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _secondBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents BarDockControl2 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents BarDockControl3 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
-    Friend WithEvents RetryGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents OptionsItem As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ViewCheck As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _exportSubMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _exportExcelButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _exportPdfButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _menuViewItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _zoomEditItem As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents _separator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _menuToolsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _menuExitItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _copyButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _redoButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _alignSubMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _alignLeftButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _alignRightButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _fontComboRepo As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _boldMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _backColorMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _foreColorMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _progressEditItem As DevExpress.XtraBars.BarEditItem
-    Friend WithEvents _progressRepo As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
-    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _groupMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _summaryMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator9 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _reportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _pivotMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator11 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _linksMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GridSplitContainer1 As DevExpress.XtraGrid.GridSplitContainer
-    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator14 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _rowMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _columnMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _cellMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _panelMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _lineMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _separator16 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _closeMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Dim adpt As String
     Dim tbl As String
@@ -184,7 +71,7 @@ Partial Public NotInheritable Class MainGridForm
         Me.FileMenu.Visibility = CType(GridHelper.BoolToIndex(showFileMenu), DevExpress.XtraBars.BarItemVisibility)
         Me.ShowGridCheck.Visibility = CType(GridHelper.BoolToIndex(showGridCheck), DevExpress.XtraBars.BarItemVisibility)
         Me.ToggleFilterCheck.Visibility = CType(GridHelper.BoolToIndex(showFilterCheck), DevExpress.XtraBars.BarItemVisibility)
-        Me.OptionsItem.Visibility = CType(GridHelper.BoolToIndex(showOptionsItem), DevExpress.XtraBars.BarItemVisibility)
+        Me.ExtraCheck.Visibility = CType(GridHelper.BoolToIndex(showOptionsItem), DevExpress.XtraBars.BarItemVisibility)
         Me.PrintItem.Visibility = CType(GridHelper.BoolToIndex(showPrintItem), DevExpress.XtraBars.BarItemVisibility)
         Me.LockCheck.Visibility = CType(GridHelper.BoolToIndex(showLockCheck), DevExpress.XtraBars.BarItemVisibility)
         Me.RefreshItem.Visibility = CType(GridHelper.BoolToIndex(showRefreshItem), DevExpress.XtraBars.BarItemVisibility)

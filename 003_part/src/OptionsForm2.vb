@@ -26,7 +26,7 @@ Partial Public NotInheritable Class OptionsForm2
     Friend WithEvents RetryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents EncodingChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents AutoStartCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents InvoiceCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GeneralOptionCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents TrayIconCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents LogCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents UpdateCheck As DevExpress.XtraEditors.CheckEdit
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class OptionsForm2
             UpdateCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143124051), False))
             LogCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False))
             TrayIconCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144252680), False))
-            InvoiceCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143124780), False))
+            GeneralOptionCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143124780), False))
             AutoStartCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143125339), False))
 
             EncodingChoice.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143125288), DBNull.Value)))

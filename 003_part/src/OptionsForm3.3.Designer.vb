@@ -47,7 +47,7 @@ Partial Public NotInheritable Class OptionsForm3
     Friend WithEvents PortLabel As System.Windows.Forms.Label
     Friend WithEvents ServerGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents LogGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents RetryLabel As System.Windows.Forms.Label
+    Friend WithEvents LogCountLabel As System.Windows.Forms.Label
     Friend WithEvents RetrySpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents VerboseCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents WarningColor As DevExpress.XtraEditors.ColorEdit

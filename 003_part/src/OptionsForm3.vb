@@ -6,25 +6,25 @@ Partial Public NotInheritable Class OptionsForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents TabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GroupMain As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents CheckOption As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents LabelTitle As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ComboMode As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents TextServer As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelServer As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextPort As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelPort As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextUser As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextPassword As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelUser As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelPassword As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelPath As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextPath As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GroupColors As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents LabelColor As System.Windows.Forms.Label
-    Friend WithEvents SpinWidth As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents LabelWidth As System.Windows.Forms.Label
-    Friend WithEvents SpinHeight As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetGroupMain As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SetCheckOption As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetLabelTitle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetComboMode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetTextServer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SetLabelServer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextPort As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelPort As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextUser As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextPassword As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelUser As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SetLabelPassword As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLabelPath As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextPath As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetGroupColors As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetLabelColor As System.Windows.Forms.Label
+    Friend WithEvents GetSpinWidth As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetLabelWidth As System.Windows.Forms.Label
+    Friend WithEvents GetSpinHeight As DevExpress.XtraEditors.SpinEdit
 
     ''' <summary>
     ''' The AppHost instance is shown with this form as owner. Any exception, including a failed
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class OptionsForm3
             lines.Add(CallerVerifier.GetString2(-1142270633))
             lines.Add(CallerVerifier.GetString2(-1142270681))
             lines.Add(CallerVerifier.GetString2(-1142270670))
-            GridHelper.FillComboBoxItems(ComboMode, lines, True, 12, False)
+            GridHelper.FillComboBoxItems(GetComboMode, lines, True, 12, False)
 
             ' The lookups and the mode list are filled first, so the saved values go into editors
             ' that already hold their items.
@@ -190,17 +190,17 @@ Partial Public NotInheritable Class OptionsForm3
                 GridHelper.ShowTimedAlert(loadEx.Message.ToString, 10000)
             End Try
 
-            TextUser.Text = mmxml.Element(CallerVerifier.GetString2(-1144347073)).Value
-            TextPath.Text = mmxml.Element(CallerVerifier.GetString2(-1144347128)).Value
-            TextPassword.Text = mmxml.Element(CallerVerifier.GetString2(-1144347117)).Value
+            GetTextUser.Text = mmxml.Element(CallerVerifier.GetString2(-1144347073)).Value
+            GetTextPath.Text = mmxml.Element(CallerVerifier.GetString2(-1144347128)).Value
+            GetTextPassword.Text = mmxml.Element(CallerVerifier.GetString2(-1144347117)).Value
 
-            TextPort.Text = mmxml.Element(CallerVerifier.GetString2(-1144346650)).Value
-            TextServer.Text = mmxml.Element(CallerVerifier.GetString2(-1144346679)).Value
-            ComboMode.Text = mmxml.Element(CallerVerifier.GetString2(-1144346658)).Value
-            CheckOption.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1144346716)).Value)
+            GetTextPort.Text = mmxml.Element(CallerVerifier.GetString2(-1144346650)).Value
+            GetTextServer.Text = mmxml.Element(CallerVerifier.GetString2(-1144346679)).Value
+            GetComboMode.Text = mmxml.Element(CallerVerifier.GetString2(-1144346658)).Value
+            SetCheckOption.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1144346716)).Value)
 
-            SpinWidth.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142271122)).Value)
-            SpinHeight.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1143652525)).Value)
+            GetSpinWidth.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142271122)).Value)
+            GetSpinHeight.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1143652525)).Value)
 
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)

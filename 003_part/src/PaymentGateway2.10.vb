@@ -14,7 +14,7 @@ Partial Module PaymentGateway2
     ''' Asks the user for a bank code, posts it, and returns the Id from the response. Every failure
     ''' path returns an empty string, so callers cannot tell a cancelled prompt from a server error.
     ''' </summary>
-    Private Async Function ReadMemoAsync(EditText As MemoEdit) As Task(Of String)
+    Private Async Function ReadMemoAsync2(EditText As MemoEdit) As Task(Of String)
         Try
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
             Await SetEnabledAsync(True)
@@ -108,7 +108,7 @@ Partial Module PaymentGateway2
         End Try
     End Function
 
-    Private Async Function ReadTextByTagAsync(MarketId As String, StatusMemo As MemoEdit) As Task(Of String)
+    Private Async Function ReadTextByTagAsync2(MarketId As String, StatusMemo As MemoEdit) As Task(Of String)
         If MarketId = String.Empty Then
             XtraMessageBox.Show("Market Id belum di definisikan", "Peringatan", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return String.Empty

@@ -10,7 +10,7 @@ Partial Module PaymentGateway2
     ''' The transaction is fetched before the summary, so if the transaction lookup fails, the
     ''' summary request is never sent.
     ''' </summary>
-    Public Async Function GetRecordByKeyAsync(ByVal id As String, ByVal Label As String) As Task(Of TransactionResult2)
+    Public Async Function GetRecordByKeyAsync2(ByVal id As String, ByVal Label As String) As Task(Of TransactionResult2)
         Try
             Dim gTransaction As TransactionResult = Await GetRecordAsync(id, Label)
             If gTransaction Is Nothing Then

@@ -184,7 +184,7 @@ Partial Module PaymentGateway2
         Return Result
     End Function
 
-    Private Async Function GetRecordAsync(token As String, taxcode As String) As Task(Of PaymentGateway2.ResultItem)
+    Private Async Function GetRecordAsync3(token As String, taxcode As String) As Task(Of PaymentGateway2.ResultItem)
         Dim Result As PaymentGateway2.ResultItem
         Try
             ' Checked before the wait form is shown or any token work is done.

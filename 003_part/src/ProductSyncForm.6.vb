@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ProductSyncForm
     ''' categories, product deletion, product upload, then cross-sells. Each step reads ids written
     ''' by the steps before it.
     ''' </summary>
-    Private Async Sub HandleClickSafely(sender As Object, e As EventArgs)
+    Private Async Sub HandleClickSafely2(sender As Object, e As EventArgs)
         Try
 
             If DatabaseHelper.ModuleId <> 2 Then

@@ -6,7 +6,7 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class RecordEditForm5
     Inherits XtraForm
 
-    Private Async Sub OpenChildForm(sender As Object, e As ItemClickEventArgs)
+    Private Async Sub OpenChildForm2(sender As Object, e As ItemClickEventArgs)
         Try
             If String.IsNullOrEmpty(SecondTextEdit.Text) Then
                 GridHelper.ShowTimedAlert($"Ingresar el NIF", 10000)

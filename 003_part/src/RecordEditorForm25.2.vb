@@ -7,32 +7,32 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class RecordEditorForm25
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents ExportMenuItem As ToolStripMenuItem
-    Friend WithEvents RefreshMenuItem As ToolStripMenuItem
-    Friend WithEvents FilterEdit As TextEdit
-    Friend WithEvents NoteLabel As LabelControl
+    Friend WithEvents GetCaptionMenuItem As ToolStripMenuItem
+    Friend WithEvents GetRefreshMenuItem As ToolStripMenuItem
+    Friend WithEvents GetFilterEdit As TextEdit
+    Friend WithEvents GetStatusLabel As LabelControl
     Friend WithEvents TitleEdit As TextEdit
-    Friend WithEvents DetailsGroupControl As GroupControl
-    Friend WithEvents NotesMemo As MemoEdit
+    Friend WithEvents GetFilterGroup As GroupControl
+    Friend WithEvents GetNotesMemo As MemoEdit
     Friend WithEvents FilterGroupControl As GroupControl
-    Friend WithEvents SearchEdit As TextEdit
-    Friend WithEvents FilePathTextEdit As TextEdit
-    Friend WithEvents ActionButton As SimpleButton
-    Friend WithEvents FileNameLabel As LabelControl
-    Friend WithEvents HintLabel As LabelControl
-    Friend WithEvents CodeEdit As TextEdit
-    Friend WithEvents TotalLabel As LabelControl
-    Friend WithEvents ExportItem As BarButtonItem
-    Friend WithEvents FirstSeparator As ToolStripSeparator
-    Friend WithEvents RemoveMenuItem As ToolStripMenuItem
+    Friend WithEvents GetSearchEdit As TextEdit
+    Friend WithEvents GetMaskEdit As TextEdit
+    Friend WithEvents GetActionButton As SimpleButton
+    Friend WithEvents GetInfoLabel As LabelControl
+    Friend WithEvents GetHintLabel As LabelControl
+    Friend WithEvents GetCodeEdit As TextEdit
+    Friend WithEvents GetTotalLabel As LabelControl
+    Friend WithEvents GetExportItem As BarButtonItem
+    Friend WithEvents GetFirstSeparator As ToolStripSeparator
+    Friend WithEvents GetEditMenuItem As ToolStripMenuItem
     Friend WithEvents FilterMenuItem As ToolStripMenuItem
-    Friend WithEvents SecondSeparator As ToolStripSeparator
-    Friend WithEvents CloseMenuItem As ToolStripMenuItem
+    Friend WithEvents GetSecondSeparator As ToolStripSeparator
+    Friend WithEvents GetCloseMenuItem As ToolStripMenuItem
     Friend WithEvents SaveItem As BarButtonItem
-    Friend WithEvents ResetButton As SimpleButton
+    Friend WithEvents GetCancelButton As SimpleButton
     Friend WithEvents LayoutMenuItem As ToolStripMenuItem
-    Friend WithEvents LayoutItemButton As BarButtonItem
-    Friend WithEvents GridSplitContainer As DevExpress.XtraGrid.GridSplitContainer
+    Friend WithEvents InfoButton As BarButtonItem
+    Friend WithEvents GetGridSplit As DevExpress.XtraGrid.GridSplitContainer
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 MyBase.Left = _parentForm.Left + 30
                 MyBase.Top = _parentForm.Top + 30
             End If
-            FilePathTextEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString()
+            GetMaskEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString()
             ApplyLookupTags()
             ClearInputs()
             UpdateBarVisibility()

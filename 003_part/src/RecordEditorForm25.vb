@@ -32,90 +32,9 @@ Partial Public NotInheritable Class RecordEditorForm25
     ''' With WithEvents, any Handles clause on these fields follows the field's value. Assigning a
     ''' new object to one of them moves its handlers to the new object.
     ''' </summary>
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
-    Friend WithEvents _mainBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _newItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _editItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _deleteItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _refreshItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _statusBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _printItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _closeItemButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _checkEditRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents _barDockTop As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barDockBottom As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barDockLeft As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barDockRight As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _statusLabelItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _checkEditRepository2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents _countStaticItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _userStaticItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _dateStaticItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _exportItemButton As BarButtonItem
-    Friend WithEvents _saveItemButton As BarButtonItem
-    Friend WithEvents _numberLabel As LabelControl
-    Friend WithEvents _searchButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _numberTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _codeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _codeTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _nameLabel As LabelControl
-    Friend WithEvents _categoryLabel As LabelControl
-    Friend WithEvents _categoryLookUpEdit As LookUpEdit
-    Friend WithEvents _filterItemButton As BarButtonItem
-    Friend WithEvents _detailsGroup As GroupControl
-    Friend WithEvents _descriptionTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _contactGroup As GroupControl
-    Friend WithEvents _phoneTextEdit As TextEdit
-    Friend WithEvents _phoneLabel As LabelControl
-    Friend WithEvents _emailTextEdit As TextEdit
-    Friend WithEvents _emailLabel As LabelControl
-    Friend WithEvents _addressTextEdit As TextEdit
-    Friend WithEvents _addressLabel As LabelControl
-    Friend WithEvents _cityTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _zipTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _cityLabel As LabelControl
-    Friend WithEvents _ownerLabel As LabelControl
-    Friend WithEvents _ownerSearchLookUpEdit As SearchLookUpEdit
-    Friend WithEvents _ownerGridView As GridView
-    Friend WithEvents _dueDateEdit As XtraEditors.DateEdit
-    Friend WithEvents _mainGridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _mainGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _gridContextMenu As ContextMenuStrip
-    Friend WithEvents _copyMenuItem As ToolStripMenuItem
-    Friend WithEvents _pasteMenuItem As ToolStripMenuItem
-    Friend WithEvents _deleteMenuItem As ToolStripMenuItem
-    Friend WithEvents _contextSeparator As ToolStripSeparator
-    Friend WithEvents _exportMenuItem As ToolStripMenuItem
-    Friend WithEvents _refreshMenuItem As ToolStripMenuItem
-    Friend WithEvents _noteTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _noteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _nameTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _notesGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _notesMemoEdit As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _fileGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _fileNameTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _filePathTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _browseFileButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fileNameLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _filePathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _amountTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _amountLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _importItemButton As BarButtonItem
-    ''' <summary>
-    ''' These three are Private, unlike the Friend fields around them, so other types in the
-    ''' assembly cannot reach them.
-    ''' </summary>
-    Private WithEvents _contextSeparator2 As ToolStripSeparator
-    Private WithEvents _duplicateMenuItem As ToolStripMenuItem
-    Private WithEvents _filterMenuItem As ToolStripMenuItem
-    Friend WithEvents _contextSeparator3 As ToolStripSeparator
-    Friend WithEvents _printMenuItem As ToolStripMenuItem
-    Friend WithEvents _reportItemButton As BarButtonItem
-    Friend WithEvents _resetButton As XtraEditors.SimpleButton
-    Friend WithEvents _layoutMenuItem As ToolStripMenuItem
-    Friend WithEvents _layoutItemButton As BarButtonItem
-    Friend WithEvents _gridSplitContainer As XtraGrid.GridSplitContainer
+    Friend WithEvents GetPrintItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetDetailsGroup As GroupControl
+    Friend WithEvents GetDeleteMenuItem As ToolStripMenuItem
 
     ''' <summary>
     ''' Loading, dirty and printing flags start cleared. Nothing is loaded or changed until code

@@ -7,61 +7,6 @@ Partial Public NotInheritable Class ReportBuilderForm
     ''' Holds designer-created components. It can be Nothing, which Dispose allows for.
     ''' </summary>
     Dim _components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' Assigning a new control to a WithEvents field moves its Handles-clause event bindings to
-    ''' that new instance.
-    ''' </summary>
-    Friend WithEvents _groupDateRange As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelDateRange As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _comboRegions As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents _labelStatus As System.Windows.Forms.Label
-    Friend WithEvents _labelCount As System.Windows.Forms.Label
-    Friend WithEvents _dateFrom As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _dateTo As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _groupOptions As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _buttonReset As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textSearch As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelSearch As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTitle As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents _buttonCancel As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonRun As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonClose As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelProgress As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _comboFields As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents _groupResults As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _tabControl As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _tabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _memoNotes As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _buttonBrowse As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textPath As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelPath As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelFormat As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _comboFormats As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents _buttonExport As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelSort As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _comboSort As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents _groupSort As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _buttonAdd As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textFilter As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelFilter As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkAll As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textMinValue As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelMinValue As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textMaxValue As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelMaxValue As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textOwner As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelOwner As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelNote As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkActive As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _groupAdvanced As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _checkArchived As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _groupOther As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _textCode As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _buttonApply As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textName As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelName As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _buttonSave As DevExpress.XtraEditors.SimpleButton
 
     Dim _pendingCount As Integer
     Dim _baselineCount As Integer

@@ -399,7 +399,7 @@ Partial Public NotInheritable Class WooCommerceSync
     ''' <summary>
     ''' Same paging and error rules as GetAttributeTermsAsync.
     ''' </summary>
-    Public Shared Async Function GetCustomersAsync(wcObject As v3.WCObject, page As Integer) As Task(Of List(Of v3.Customer))
+    Public Shared Async Function GetCustomersAsync2(wcObject As v3.WCObject, page As Integer) As Task(Of List(Of v3.Customer))
 
         Return Await wcObject.Customer.GetAll(New Dictionary(Of String, String) From {{"page", page.ToString()}})
     End Function

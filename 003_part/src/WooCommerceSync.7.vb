@@ -179,7 +179,7 @@ Partial Public NotInheritable Class WooCommerceSync
     ''' variations at 20 per page give pages of 20, 20 and 5. Page 4 is empty and ends the loop
     ''' after 4 requests. Returns Nothing on error, not an empty list.
     ''' </summary>
-    Private Shared Async Function GetVariationsAsync(ByVal _wcObject As WooCommerceNET.WooCommerce.v3.WCObject, ByVal _maxPages As Integer, ByVal _pageSize As Integer) As Task(Of List(Of WooCommerceNET.WooCommerce.v3.Variation))
+    Private Shared Async Function GetVariationsAsync2(ByVal _wcObject As WooCommerceNET.WooCommerce.v3.WCObject, ByVal _maxPages As Integer, ByVal _pageSize As Integer) As Task(Of List(Of WooCommerceNET.WooCommerce.v3.Variation))
         Try
 
             ' A positive page setting overrides the _pageSize argument.
