@@ -172,7 +172,7 @@ Public NotInheritable Class ReportParametersForm6
             RegionCombo.CheckAll()
 
             'auslesen der Vorlage und anzeigen des Vorlagennamens
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 SearchText.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, CallerVerifier.GetString2(-1142196968))
             Else
                 FilterGroup.Visible = False
@@ -200,7 +200,7 @@ Public NotInheritable Class ReportParametersForm6
                 Exit Sub
             End If
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
                 Dim xtr As XtraReport
                 xtr = GridHelper.LoadReportLayout(SearchText.Text, False)
 
@@ -250,7 +250,7 @@ Public NotInheritable Class ReportParametersForm6
 
             Else
                 DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim sqlConnection2 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
+                Dim sqlConnection2 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144368560))
                 sqlConnection2.SelectCommand.CommandText = GetAUSW2()
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144746991))
@@ -322,7 +322,7 @@ Public NotInheritable Class ReportParametersForm6
 
             Else
                 DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim sqlConnection2 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
+                Dim sqlConnection2 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(GetSQLSTRING(), DataAccess2.SharedConnection)
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144368560))
                 sqlConnection2.SelectCommand.CommandText = GetAUSW2()
                 sqlConnection2.Fill(DB, CallerVerifier.GetString2(-1144746991))
@@ -760,7 +760,7 @@ Public NotInheritable Class ReportParametersForm6
 
             DB = GetAuftragsSpalten()
 
-            If MainMenuHelper.StateCode = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
+            If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
 
                 Dim xtr As XtraReport
                 xtr = GridHelper.LoadReportLayout(CallerVerifier.GetString2(-1142225763), True)
