@@ -294,7 +294,15 @@ namespace DevExpress.XtraEditors.Repository
         }
         public string GetDisplayText(FormatInfo format, object editValue) { return (format ?? DisplayFormat).GetDisplayText(editValue); }
 
-        // The editor of this kind that uses this item as its Properties.
+        // The editor of this kind that uses this item as its Properties (grids and bars host it).
+        public virtual BaseEdit CreateEditor()
+        {
+            string name = GetType().Namespace.Replace(".Repository", "") + "." + EditorTypeName;
+            var type = GetType().Assembly.GetType(name) ?? typeof(TextEdit);
+            var edit = (BaseEdit)Activator.CreateInstance(type);
+            edit.SetProperties(this);
+            return edit;
+        }
 
         public virtual void Assign(RepositoryItem item)
         {

@@ -182,6 +182,7 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemProgressBar : RepositoryItemBaseProgressBar
     {
+        public override string EditorTypeName { get { return "ProgressBarControl"; } }
         int minimum, maximum = 100;
         public int Minimum { get { return minimum; } set { minimum = value; OnPropertiesChanged(); } }
         public int Maximum { get { return maximum; } set { maximum = value; OnPropertiesChanged(); } }
