@@ -309,18 +309,22 @@ namespace DevExpress.XtraEditors.Repository
 
 namespace DevExpress.XtraWaitForm
 {
-    // The base of the program's own wait form (passed to SplashScreenManager.ShowForm).
+    // The base of the program's own wait form (passed to SplashScreenManager.ShowForm): a progress panel
+    // whose caption and description SplashScreenManager.Default.SetWaitFormCaption/Description set.
     public partial class WaitForm : DevExpress.XtraEditors.XtraForm
     {
+        readonly ProgressPanel panel = new ProgressPanel { Dock = DockStyle.Fill };
         public WaitForm()
         {
             FormBorderStyle = FormBorderStyle.FixedSingle;
             StartPosition = FormStartPosition.CenterParent;
             ShowInTaskbar = false;
             ControlBox = false;
+            ClientSize = new Size(246, 66);
+            Controls.Add(panel);
         }
-        public virtual void SetCaption(string caption) { }
-        public virtual void SetDescription(string description) { }
+        public virtual void SetCaption(string caption) { panel.Caption = caption; }
+        public virtual void SetDescription(string description) { panel.Description = description; }
         public virtual void ProcessCommand(Enum cmd, object arg) { }
     }
 }
