@@ -92,6 +92,7 @@ namespace DevExpress.XtraEditors.Controls
         public string ErrorText { get; set; }
         public Exception Exception { get; }
         public ExceptionMode ExceptionMode { get; set; }
+        public string WindowCaption { get; set; }
     }
 
     public class InvalidValueExceptionEventArgs : ExceptionEventArgs

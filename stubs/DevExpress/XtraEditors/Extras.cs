@@ -14,21 +14,23 @@ namespace DevExpress.XtraEditors.Repository
     // A combo box of the installed font names.
     public class RepositoryItemFontEdit : RepositoryItemComboBox
     {
+        protected internal override Type EditorType { get { return typeof(ComboBoxEdit); } }
         public RepositoryItemFontEdit()
         {
             using (var fonts = new InstalledFontCollection()) Items.AddRange(fonts.Families.Select(f => (object)f.Name));
         }
     }
 
-    public class RepositoryItemPopupGalleryEdit : RepositoryItemComboBox { }
+    public class RepositoryItemPopupGalleryEdit : RepositoryItemComboBox { protected internal override Type EditorType { get { return typeof(ComboBoxEdit); } } }
 
     public class RepositoryItemRichTextEdit : RepositoryItemMemoEdit
     {
+        protected internal override Type EditorType { get { return typeof(MemoEdit); } }
         public object DocumentFormat { get; set; }
         public Encoding Encoding { get; set; }
     }
 
-    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { }
+    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { protected internal override Type EditorType { get { return typeof(SpinEdit); } } }
 }
 
 namespace DevExpress.XtraEditors

@@ -176,6 +176,7 @@ namespace DevExpress.XtraEditors.Repository
 {
     public class RepositoryItemBaseProgressBar : RepositoryItem
     {
+        protected internal override Type EditorType { get { return typeof(ProgressBarControl); } }
         public bool ShowTitle { get; set; }
         public bool PercentView { get; set; } = true;
     }
