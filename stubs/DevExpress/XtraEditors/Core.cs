@@ -3,7 +3,6 @@
 using System;
 using System.ComponentModel;
 using System.Drawing;
-using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
 using DevExpress.XtraEditors.Controls;
@@ -304,19 +303,6 @@ namespace DevExpress.XtraEditors.Repository
             edit.SetProperties(this);
             return edit;
         }
-
-        // The editor of this kind that uses this item as its Properties (grid cells and bar items edit with it).
-        public virtual BaseEdit CreateEditor()
-        {
-            string name = GetType().Namespace.Replace(".Repository", "") + "." + GetType().Name.Replace("RepositoryItem", "");
-            var type = new[] { "", "Edit", "Control" }.Select(suffix => GetType().Assembly.GetType(name + suffix)).FirstOrDefault(t => t != null && typeof(BaseEdit).IsAssignableFrom(t));
-            var edit = (BaseEdit)Activator.CreateInstance(type ?? EditorType);
-            edit.SetProperties(this);
-            return edit;
-        }
-
-        // The editor kind of items whose name is not an editor's name.
-        protected internal virtual Type EditorType { get { return typeof(TextEdit); } }
 
         public virtual void Assign(RepositoryItem item)
         {

@@ -14,23 +14,22 @@ namespace DevExpress.XtraEditors.Repository
     // A combo box of the installed font names.
     public class RepositoryItemFontEdit : RepositoryItemComboBox
     {
-        protected internal override Type EditorType { get { return typeof(ComboBoxEdit); } }
         public RepositoryItemFontEdit()
         {
             using (var fonts = new InstalledFontCollection()) Items.AddRange(fonts.Families.Select(f => (object)f.Name));
         }
     }
 
-    public class RepositoryItemPopupGalleryEdit : RepositoryItemComboBox { protected internal override Type EditorType { get { return typeof(ComboBoxEdit); } } }
+    public class RepositoryItemPopupGalleryEdit : RepositoryItemComboBox { }
 
     public class RepositoryItemRichTextEdit : RepositoryItemMemoEdit
     {
-        protected internal override Type EditorType { get { return typeof(MemoEdit); } }
+        public override string EditorTypeName { get { return "MemoEdit"; } }
         public object DocumentFormat { get; set; }
         public Encoding Encoding { get; set; }
     }
 
-    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { protected internal override Type EditorType { get { return typeof(SpinEdit); } } }
+    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { public override string EditorTypeName { get { return "SpinEdit"; } } }
 }
 
 namespace DevExpress.XtraEditors

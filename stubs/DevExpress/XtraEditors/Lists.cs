@@ -176,14 +176,13 @@ namespace DevExpress.XtraEditors.Repository
 {
     public class RepositoryItemBaseProgressBar : RepositoryItem
     {
-        protected internal override Type EditorType { get { return typeof(ProgressBarControl); } }
+        public override string EditorTypeName { get { return "ProgressBarControl"; } }
         public bool ShowTitle { get; set; }
         public bool PercentView { get; set; } = true;
     }
 
     public class RepositoryItemProgressBar : RepositoryItemBaseProgressBar
     {
-        public override string EditorTypeName { get { return "ProgressBarControl"; } }
         int minimum, maximum = 100;
         public int Minimum { get { return minimum; } set { minimum = value; OnPropertiesChanged(); } }
         public int Maximum { get { return maximum; } set { maximum = value; OnPropertiesChanged(); } }
