@@ -24,11 +24,12 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemRichTextEdit : RepositoryItemMemoEdit
     {
+        public override string EditorTypeName { get { return "MemoEdit"; } }
         public object DocumentFormat { get; set; }
         public Encoding Encoding { get; set; }
     }
 
-    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { }
+    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { public override string EditorTypeName { get { return "SpinEdit"; } } }
 }
 
 namespace DevExpress.XtraEditors
