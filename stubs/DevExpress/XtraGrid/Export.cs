@@ -1,9 +1,9 @@
 // Stand-in for DevExpress.XtraGrid (not served here): the view's print preview and exports. The rows of
-// the visible columns go to a preview window (PrintDocument), to xls/xlsx (NPOI), PDF (PDFsharp) and text files.
+// the visible columns are laid out as pages of the printing stand-in (preview, printer, PDF), or go to
+// xls/xlsx files (NPOI) and text files.
 using System;
 using System.Collections.Generic;
 using System.Drawing;
-using System.Drawing.Printing;
 using System.IO;
 using System.Linq;
 using System.Net;
@@ -27,62 +27,63 @@ namespace DevExpress.XtraGrid.Views.Base
             return rows;
         }
 
-        public override void ShowPrintPreview()
-        {
-            using (var document = PrintDocument())
-            using (var dialog = new PrintPreviewDialog { Document = document, Width = 900, Height = 700 })
-                dialog.ShowDialog(GridControl == null ? null : GridControl.FindForm());
-        }
+        public override void ShowPrintPreview() { PrintedRows().ShowPreview(GridControl == null ? null : GridControl.FindForm(), true); }
+        public override void Print() { PrintedRows().Print(null, false); }
+        public override void ExportToPdf(string filePath) { PrintedRows().ExportToPdf(filePath); }
 
-        public override void Print()
-        {
-            using (var document = PrintDocument()) document.Print();
-        }
-
-        // Pages of the rows: a header line of captions, then one line a row, the columns sized to the page width.
-        PrintDocument PrintDocument()
+        // The rows laid out on pages by the printing stand-in: a header line of captions on every page,
+        // then one line a row, the columns sized in proportion to their widths across the page.
+        DevExpress.XtraPrinting.Document PrintedRows()
         {
             var columns = ShownColumns();
-            var header = columns.Select(c => c.Caption).ToArray();
             var rows = TextRows(columns);
+            var doc = new DevExpress.XtraPrinting.Document();
+            var area = doc.ContentArea;
             var font = new Font(FontFamily.GenericSansSerif, 8f);
             var bold = new Font(font, FontStyle.Bold);
-            int next = 0;
-            var document = new PrintDocument { DocumentName = ViewCaption ?? Name ?? "Grid" };
-            document.BeginPrint += (s, e) => next = 0;
-            document.PrintPage += (s, e) =>
+            float total = Math.Max(1, columns.Sum(c => Math.Max(c.Width, 20))), lineHeight = 16;
+            var widths = columns.Select(c => area.Width * Math.Max(c.Width, 20) / total).ToArray();
+            DevExpress.XtraPrinting.Page page = null;
+            float y = 0;
+            Action<string[], Font> line = (cells, f) =>
             {
-                var area = e.MarginBounds;
-                float total = Math.Max(1, columns.Sum(c => Math.Max(c.Width, 20)));
-                var widths = columns.Select(c => area.Width * Math.Max(c.Width, 20) / total).ToArray();
-                float lineHeight = font.GetHeight(e.Graphics) + 4, y = area.Top;
-                Action<string[], Font> line = (cells, f) =>
+                float x = area.Left;
+                for (int i = 0; i < cells.Length; i++)
                 {
-                    float x = area.Left;
-                    for (int i = 0; i < cells.Length; i++)
+                    page.Bricks.Add(new DevExpress.XtraPrinting.Brick
                     {
-                        e.Graphics.DrawString(cells[i], f, Brushes.Black, new RectangleF(x + 2, y + 2, widths[i] - 4, lineHeight - 2), new StringFormat(StringFormatFlags.NoWrap) { Trimming = StringTrimming.EllipsisCharacter });
-                        e.Graphics.DrawRectangle(Pens.Gray, x, y, widths[i], lineHeight);
-                        x += widths[i];
-                    }
-                    y += lineHeight;
-                };
+                        Rect = new RectangleF(x, y, widths[i], lineHeight), Text = cells[i], Font = f, WordWrap = false,
+                        Borders = DevExpress.XtraPrinting.BorderSide.All, BorderColor = Color.Gray, PadLeft = 2, PadRight = 2,
+                        Alignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+                    });
+                    x += widths[i];
+                }
+                y += lineHeight;
+            };
+            var header = columns.Select(c => c.Caption).ToArray();
+            int next = 0;
+            do
+            {
+                page = doc.AddPage();
+                y = area.Top;
                 line(header, bold);
                 while (next < rows.Count && y + lineHeight <= area.Bottom) line(rows[next++], font);
-                e.HasMorePages = next < rows.Count;
-            };
-            document.Disposed += (s, e) => { font.Dispose(); bold.Dispose(); };
-            return document;
+            } while (next < rows.Count);
+            return doc;
         }
 
-        public override void ExportToXls(string filePath) { WriteWorkbook(new NPOI.HSSF.UserModel.HSSFWorkbook(), filePath); }
-        public override void ExportToXlsx(string filePath) { WriteWorkbook(new NPOI.XSSF.UserModel.XSSFWorkbook(), filePath); }
+        public override void ExportToXls(string filePath) { WriteWorkbook(new NPOI.HSSF.UserModel.HSSFWorkbook(), filePath, null); }
+        public override void ExportToXlsx(string filePath) { WriteWorkbook(new NPOI.XSSF.UserModel.XSSFWorkbook(), filePath, null); }
+        public void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options)
+        {
+            WriteWorkbook(new NPOI.XSSF.UserModel.XSSFWorkbook(), filePath, options == null ? null : options.SheetName);
+        }
 
         // One sheet: the captions in the first row, then the rows, numbers and dates as such.
-        void WriteWorkbook(NPOI.SS.UserModel.IWorkbook book, string filePath)
+        void WriteWorkbook(NPOI.SS.UserModel.IWorkbook book, string filePath, string sheetName)
         {
             var columns = ShownColumns();
-            var sheet = book.CreateSheet(string.IsNullOrEmpty(ViewCaption) ? "Sheet1" : ViewCaption);
+            var sheet = book.CreateSheet(!string.IsNullOrEmpty(sheetName) ? sheetName : string.IsNullOrEmpty(ViewCaption) ? "Sheet1" : ViewCaption);
             var dates = book.CreateCellStyle();
             dates.DataFormat = book.CreateDataFormat().GetFormat("yyyy-mm-dd hh:mm");
             var top = sheet.CreateRow(0);
@@ -146,40 +147,5 @@ namespace DevExpress.XtraGrid.Views.Base
             File.WriteAllText(filePath, rtf.Append("}").ToString(), Encoding.ASCII);
         }
 
-        public override void ExportToPdf(string filePath)
-        {
-            var columns = ShownColumns();
-            var rows = TextRows(columns);
-            var pdf = new PdfSharp.Pdf.PdfDocument();
-            var font = new PdfSharp.Drawing.XFont("Arial", 8);
-            var bold = new PdfSharp.Drawing.XFont("Arial", 8, PdfSharp.Drawing.XFontStyleEx.Bold);
-            int next = -1;
-            while (next < rows.Count)
-            {
-                var page = pdf.AddPage();
-                using (var g = PdfSharp.Drawing.XGraphics.FromPdfPage(page))
-                {
-                    double left = 30, width = page.Width.Point - 60, y = 30, lineHeight = 14;
-                    double total = Math.Max(1, columns.Sum(c => Math.Max(c.Width, 20)));
-                    var widths = columns.Select(c => width * Math.Max(c.Width, 20) / total).ToArray();
-                    Action<string[], PdfSharp.Drawing.XFont> line = (cells, f) =>
-                    {
-                        double x = left;
-                        for (int i = 0; i < cells.Length; i++)
-                        {
-                            g.DrawRectangle(PdfSharp.Drawing.XPens.Gray, x, y, widths[i], lineHeight);
-                            g.DrawString(cells[i], f, PdfSharp.Drawing.XBrushes.Black, new PdfSharp.Drawing.XRect(x + 2, y + 2, widths[i] - 4, lineHeight - 2), PdfSharp.Drawing.XStringFormats.TopLeft);
-                            x += widths[i];
-                        }
-                        y += lineHeight;
-                    };
-                    line(columns.Select(c => c.Caption).ToArray(), bold);
-                    if (next < 0) next = 0;
-                    while (next < rows.Count && y + lineHeight <= page.Height.Point - 30) line(rows[next++], font);
-                }
-                if (rows.Count == 0) break;
-            }
-            pdf.Save(filePath);
-        }
     }
 }
