@@ -135,6 +135,9 @@ namespace DevExpress.XtraGrid
         public void HideCustomization() { var v = MainView as GridView; if (v != null) v.HideCustomization(); }
         public DevExpress.XtraGrid.Views.Grid.Customization.CustomizationForm CustomizationForm { get { var v = MainView as GridView; return v == null ? null : v.CustomizationForm; } }
 
+        // The rows' right-click menu is the grid's.
+        protected override void OnContextMenuStripChanged(EventArgs e) { base.OnContextMenuStripChanged(e); Table.ContextMenuStrip = ContextMenuStrip; }
+
         protected override void Dispose(bool disposing)
         {
             if (disposing) Table.Dispose();

@@ -94,15 +94,46 @@ namespace DevExpress.XtraGrid.Views.Grid
 {
     public partial class GridView
     {
-        // The colours and font that RowStyle, RowCellStyle and the column's AppearanceCell set.
+        // The colours, font and alignment that the column's AppearanceCell, RowStyle and RowCellStyle set.
         partial void ApplyAppearance(GridColumn column, AppearanceObject appearance, DataGridViewCellStyle style)
         {
-            foreach (var a in new[] { column.AppearanceCell, appearance })
+            foreach (var a in new[] { column.AppearanceCell, appearance }) Lay(a, style);
+        }
+
+        static void Lay(AppearanceObject a, DataGridViewCellStyle style)
+        {
+            if (a.Options.UseBackColor && !a.BackColor.IsEmpty) style.BackColor = a.BackColor;
+            if (a.Options.UseForeColor && !a.ForeColor.IsEmpty) style.ForeColor = a.ForeColor;
+            if (a.Options.UseFont) style.Font = a.Font;
+            var h = a.TextOptions.HAlignment;
+            if (h != HorzAlignment.Default) style.Alignment = h == HorzAlignment.Near ? DataGridViewContentAlignment.MiddleLeft : h == HorzAlignment.Center ? DataGridViewContentAlignment.MiddleCenter : DataGridViewContentAlignment.MiddleRight;
+            if (a.TextOptions.WordWrap == WordWrap.Wrap) style.WrapMode = DataGridViewTriState.True;
+        }
+
+        // The view's header, row, even/odd row and selection appearances on the DataGridView's styles.
+        bool watchingAppearance;
+        partial void ApplyViewAppearance(DataGridView table)
+        {
+            if (!watchingAppearance)
             {
-                if (a.Options.UseBackColor && !a.BackColor.IsEmpty) style.BackColor = a.BackColor;
-                if (a.Options.UseForeColor && !a.ForeColor.IsEmpty) style.ForeColor = a.ForeColor;
-                if (a.Options.UseFont) style.Font = a.Font;
+                watchingAppearance = true;
+                foreach (var a in new[] { Appearance.HeaderPanel, Appearance.Row, Appearance.EvenRow, Appearance.OddRow, Appearance.SelectedRow, Appearance.FocusedRow })
+                    a.Changed += (s, e) => { if (Table != null) ApplyViewAppearance(Table); };
             }
+            Lay(Appearance.HeaderPanel, table.ColumnHeadersDefaultCellStyle);
+            Lay(Appearance.Row, table.DefaultCellStyle);
+            // Rows 0, 2, 4... are the even rows; the DataGridView's alternating rows are the odd ones.
+            if (OptionsView.EnableAppearanceEvenRow)
+            {
+                Lay(Appearance.EvenRow, table.RowsDefaultCellStyle);
+                table.AlternatingRowsDefaultCellStyle.BackColor = table.DefaultCellStyle.BackColor;
+                table.AlternatingRowsDefaultCellStyle.ForeColor = table.DefaultCellStyle.ForeColor;
+            }
+            if (OptionsView.EnableAppearanceOddRow) Lay(Appearance.OddRow, table.AlternatingRowsDefaultCellStyle);
+            var selected = Appearance.FocusedRow.Options.UseBackColor ? Appearance.FocusedRow : Appearance.SelectedRow;
+            if (selected.Options.UseBackColor) table.DefaultCellStyle.SelectionBackColor = selected.BackColor;
+            if (selected.Options.UseForeColor) table.DefaultCellStyle.SelectionForeColor = selected.ForeColor;
+            foreach (var c in Columns) if (c.Shown != null) Lay(c.AppearanceHeader, c.Shown.HeaderCell.Style);
         }
     }
 }

@@ -84,7 +84,9 @@ namespace DevExpress.XtraGrid.Views.Grid
                 : focusCellOnly ? DataGridViewSelectionMode.CellSelect : DataGridViewSelectionMode.FullRowSelect;
             t.ScrollBars = horzScroll == ScrollVisibility.Never ? ScrollBars.Vertical : ScrollBars.Both;
             foreach (var c in Columns) c.Apply();
+            ApplyViewAppearance(t);
         }
+        partial void ApplyViewAppearance(DataGridView table);
         bool focusCellOnly { get { return behavior.Editable && !behavior.ReadOnly && !selection.MultiSelect; } }
 
         bool AllowNewItemRow { get { return view.NewItemRowPosition != NewItemRowPosition.None && behavior.AllowAddRows && behavior.Editable && !behavior.ReadOnly; } }

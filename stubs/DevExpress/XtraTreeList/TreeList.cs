@@ -128,13 +128,11 @@ namespace DevExpress.XtraTreeList
         public TreeListNode FindNodeByID(int id) { return AllNodes().FirstOrDefault(n => n.Id == id); }
         public TreeListNode FindNodeByKeyID(object key)
         {
-            var column = Columns.ColumnByFieldName(KeyFieldName);
-            return column == null ? null : AllNodes().FirstOrDefault(n => object.Equals(n.GetValue(column), key) || Convert.ToString(n.GetValue(column)) == Convert.ToString(key));
+            return AllNodes().FirstOrDefault(n => object.Equals(n.GetValue(KeyFieldName), key) || Convert.ToString(n.GetValue(KeyFieldName)) == Convert.ToString(key));
         }
         public TreeListNode FindNodeByFieldValue(string fieldName, object value)
         {
-            var column = Columns.ColumnByFieldName(fieldName);
-            return column == null ? null : AllNodes().FirstOrDefault(n => Convert.ToString(n.GetValue(column)) == Convert.ToString(value));
+            return AllNodes().FirstOrDefault(n => Convert.ToString(n.GetValue(fieldName)) == Convert.ToString(value));
         }
 
         internal int NextId;
@@ -224,7 +222,7 @@ namespace DevExpress.XtraTreeList
                 foreach (var row in list)
                 {
                     var values = Columns.Select(c => { var p = fields.Find(c.FieldName, true); return p == null ? null : p.GetValue(row); }).ToArray();
-                    var node = new TreeListNode(this, NextId++, values);
+                    var node = new TreeListNode(this, NextId++, values) { Row = row, Fields = fields };
                     string k = key == null ? null : Convert.ToString(key.GetValue(row));
                     if (k != null) byKey[k] = node;
                     var p2 = parent == null ? null : parent.GetValue(row);
@@ -334,6 +332,9 @@ namespace DevExpress.XtraTreeList.Nodes
         }
 
         public int Id { get; private set; }
+        // The DataSource row of a bound node: fields that are no column (the key, the parent) are read from it.
+        internal object Row;
+        internal PropertyDescriptorCollection Fields;
         public TreeList TreeList { get { return tree; } }
         public TreeListNodes Nodes { get; private set; }
         public TreeListNode ParentNode { get { return TreeList.NodeOf(Shown.Parent); } }
@@ -357,7 +358,13 @@ namespace DevExpress.XtraTreeList.Nodes
             var byName = tree.Columns.ColumnByFieldName(Convert.ToString(column)) ?? tree.Columns.ColumnByName(Convert.ToString(column));
             return byName == null ? -1 : byName.AbsoluteIndex;
         }
-        public object GetValue(object column) { int i = IndexOf(column); return i >= 0 && i < values.Length ? values[i] : null; }
+        public object GetValue(object column)
+        {
+            int i = IndexOf(column);
+            if (i >= 0) return i < values.Length ? values[i] : null;
+            var field = Row == null || !(column is string) ? null : Fields.Find((string)column, true);
+            return field == null ? null : field.GetValue(Row);
+        }
         public string GetDisplayText(object column) { return Convert.ToString(GetValue(column)); }
         public void SetValue(object column, object value)
         {
