@@ -17,7 +17,7 @@ namespace DevExpress.XtraCharts.UI
     public class ChangeAppearanceGalleryBaseItem : RibbonGalleryBarItem { }
     public class ChangePaletteGalleryBaseItem : BarButtonItem { }
     public class ChangeSeriesViewBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class ChangeSeriesViewRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class ChangeSeriesViewRepositoryItemComboBox : RepositoryItemComboBox { }
     public class ChartAnnotationsRibbonPageGroup : RibbonPageGroup { }
     public class ChartAppearanceRibbonPageGroup : RibbonPageGroup { }
     // Links the command items to the control they act on.
@@ -57,107 +57,107 @@ namespace DevExpress.XtraCharts.UI
     public class ChartTemplatesRibbonPageGroup : RibbonPageGroup { }
     public class ChartTypeRibbonPageGroup : RibbonPageGroup { }
     public class ChartWizardRibbonPageGroup : RibbonPageGroup { }
-    public class CreateArea3DChartItem : BarButtonItem { }
+    public class CreateArea3DChartItem : GalleryItem { }
     public class CreateAreaBaseItem : BarButtonItem { }
-    public class CreateAreaChartItem : BarButtonItem { }
-    public class CreateBar3DChartItem : BarButtonItem { }
+    public class CreateAreaChartItem : GalleryItem { }
+    public class CreateBar3DChartItem : GalleryItem { }
     public class CreateBarBaseItem : BarButtonItem { }
-    public class CreateBarChartItem : BarButtonItem { }
-    public class CreateBoxPlotChartItem : BarButtonItem { }
-    public class CreateBubbleChartItem : BarButtonItem { }
-    public class CreateCandleStickChartItem : BarButtonItem { }
+    public class CreateBarChartItem : GalleryItem { }
+    public class CreateBoxPlotChartItem : GalleryItem { }
+    public class CreateBubbleChartItem : GalleryItem { }
+    public class CreateCandleStickChartItem : GalleryItem { }
     public class CreateChartOtherRibbonPage : RibbonPage { }
     public class CreateChartRibbonPage : RibbonPage { }
-    public class CreateConeBar3DChartItem : BarButtonItem { }
-    public class CreateConeFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreateConeManhattanBarChartItem : BarButtonItem { }
-    public class CreateConeSideBySideFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreateConeSideBySideStackedBar3DChartItem : BarButtonItem { }
-    public class CreateConeStackedBar3DChartItem : BarButtonItem { }
-    public class CreateCylinderBar3DChartItem : BarButtonItem { }
-    public class CreateCylinderFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreateCylinderManhattanBarChartItem : BarButtonItem { }
-    public class CreateCylinderSideBySideFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreateCylinderSideBySideStackedBar3DChartItem : BarButtonItem { }
-    public class CreateCylinderStackedBar3DChartItem : BarButtonItem { }
-    public class CreateDoughnut3DChartItem : BarButtonItem { }
-    public class CreateDoughnutChartItem : BarButtonItem { }
+    public class CreateConeBar3DChartItem : GalleryItem { }
+    public class CreateConeFullStackedBar3DChartItem : GalleryItem { }
+    public class CreateConeManhattanBarChartItem : GalleryItem { }
+    public class CreateConeSideBySideFullStackedBar3DChartItem : GalleryItem { }
+    public class CreateConeSideBySideStackedBar3DChartItem : GalleryItem { }
+    public class CreateConeStackedBar3DChartItem : GalleryItem { }
+    public class CreateCylinderBar3DChartItem : GalleryItem { }
+    public class CreateCylinderFullStackedBar3DChartItem : GalleryItem { }
+    public class CreateCylinderManhattanBarChartItem : GalleryItem { }
+    public class CreateCylinderSideBySideFullStackedBar3DChartItem : GalleryItem { }
+    public class CreateCylinderSideBySideStackedBar3DChartItem : GalleryItem { }
+    public class CreateCylinderStackedBar3DChartItem : GalleryItem { }
+    public class CreateDoughnut3DChartItem : GalleryItem { }
+    public class CreateDoughnutChartItem : GalleryItem { }
     public class CreateExportBaseItem : BarSubItem { }
     public class CreateExportToImageBaseItem : BarSubItem { }
     public class CreateFinancialChartRibbonPage : RibbonPage { }
-    public class CreateFullStackedArea3DChartItem : BarButtonItem { }
-    public class CreateFullStackedAreaChartItem : BarButtonItem { }
-    public class CreateFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreateFullStackedBarChartItem : BarButtonItem { }
-    public class CreateFullStackedLine3DChartItem : BarButtonItem { }
-    public class CreateFullStackedLineChartItem : BarButtonItem { }
-    public class CreateFullStackedSplineArea3DChartItem : BarButtonItem { }
-    public class CreateFullStackedSplineAreaChartItem : BarButtonItem { }
-    public class CreateFullStackedStepAreaChartItem : BarButtonItem { }
-    public class CreateFunnel3DChartItem : BarButtonItem { }
-    public class CreateFunnelChartItem : BarButtonItem { }
-    public class CreateGanttChartItem : BarButtonItem { }
-    public class CreateLine3DChartItem : BarButtonItem { }
+    public class CreateFullStackedArea3DChartItem : GalleryItem { }
+    public class CreateFullStackedAreaChartItem : GalleryItem { }
+    public class CreateFullStackedBar3DChartItem : GalleryItem { }
+    public class CreateFullStackedBarChartItem : GalleryItem { }
+    public class CreateFullStackedLine3DChartItem : GalleryItem { }
+    public class CreateFullStackedLineChartItem : GalleryItem { }
+    public class CreateFullStackedSplineArea3DChartItem : GalleryItem { }
+    public class CreateFullStackedSplineAreaChartItem : GalleryItem { }
+    public class CreateFullStackedStepAreaChartItem : GalleryItem { }
+    public class CreateFunnel3DChartItem : GalleryItem { }
+    public class CreateFunnelChartItem : GalleryItem { }
+    public class CreateGanttChartItem : GalleryItem { }
+    public class CreateLine3DChartItem : GalleryItem { }
     public class CreateLineBaseItem : BarButtonItem { }
-    public class CreateLineChartItem : BarButtonItem { }
-    public class CreateManhattanBarChartItem : BarButtonItem { }
-    public class CreateNestedDoughnutChartItem : BarButtonItem { }
+    public class CreateLineChartItem : GalleryItem { }
+    public class CreateManhattanBarChartItem : GalleryItem { }
+    public class CreateNestedDoughnutChartItem : GalleryItem { }
     public class CreateOtherSeriesTypesBaseItem : BarButtonItem { }
-    public class CreatePie3DChartItem : BarButtonItem { }
+    public class CreatePie3DChartItem : GalleryItem { }
     public class CreatePieBaseItem : BarButtonItem { }
-    public class CreatePieChartItem : BarButtonItem { }
-    public class CreatePointChartItem : BarButtonItem { }
-    public class CreatePolarAreaChartItem : BarButtonItem { }
-    public class CreatePolarLineChartItem : BarButtonItem { }
-    public class CreatePolarPointChartItem : BarButtonItem { }
-    public class CreatePolarRangeAreaChartItem : BarButtonItem { }
-    public class CreatePyramidBar3DChartItem : BarButtonItem { }
-    public class CreatePyramidFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreatePyramidManhattanBarChartItem : BarButtonItem { }
-    public class CreatePyramidSideBySideFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreatePyramidSideBySideStackedBar3DChartItem : BarButtonItem { }
-    public class CreatePyramidStackedBar3DChartItem : BarButtonItem { }
-    public class CreateRadarAreaChartItem : BarButtonItem { }
-    public class CreateRadarLineChartItem : BarButtonItem { }
-    public class CreateRadarPointChartItem : BarButtonItem { }
-    public class CreateRadarRangeAreaChartItem : BarButtonItem { }
-    public class CreateRangeArea3DChartItem : BarButtonItem { }
-    public class CreateRangeAreaChartItem : BarButtonItem { }
-    public class CreateRangeBarChartItem : BarButtonItem { }
+    public class CreatePieChartItem : GalleryItem { }
+    public class CreatePointChartItem : GalleryItem { }
+    public class CreatePolarAreaChartItem : GalleryItem { }
+    public class CreatePolarLineChartItem : GalleryItem { }
+    public class CreatePolarPointChartItem : GalleryItem { }
+    public class CreatePolarRangeAreaChartItem : GalleryItem { }
+    public class CreatePyramidBar3DChartItem : GalleryItem { }
+    public class CreatePyramidFullStackedBar3DChartItem : GalleryItem { }
+    public class CreatePyramidManhattanBarChartItem : GalleryItem { }
+    public class CreatePyramidSideBySideFullStackedBar3DChartItem : GalleryItem { }
+    public class CreatePyramidSideBySideStackedBar3DChartItem : GalleryItem { }
+    public class CreatePyramidStackedBar3DChartItem : GalleryItem { }
+    public class CreateRadarAreaChartItem : GalleryItem { }
+    public class CreateRadarLineChartItem : GalleryItem { }
+    public class CreateRadarPointChartItem : GalleryItem { }
+    public class CreateRadarRangeAreaChartItem : GalleryItem { }
+    public class CreateRangeArea3DChartItem : GalleryItem { }
+    public class CreateRangeAreaChartItem : GalleryItem { }
+    public class CreateRangeBarChartItem : GalleryItem { }
     public class CreateRotatedBarBaseItem : BarButtonItem { }
-    public class CreateRotatedBarChartItem : BarButtonItem { }
-    public class CreateRotatedFullStackedBarChartItem : BarButtonItem { }
-    public class CreateRotatedSideBySideFullStackedBarChartItem : BarButtonItem { }
-    public class CreateRotatedSideBySideStackedBarChartItem : BarButtonItem { }
-    public class CreateRotatedStackedBarChartItem : BarButtonItem { }
-    public class CreateScatterLineChartItem : BarButtonItem { }
-    public class CreateScatterPolarLineChartItem : BarButtonItem { }
-    public class CreateScatterRadarLineChartItem : BarButtonItem { }
-    public class CreateSideBySideFullStackedBar3DChartItem : BarButtonItem { }
-    public class CreateSideBySideFullStackedBarChartItem : BarButtonItem { }
-    public class CreateSideBySideGanttChartItem : BarButtonItem { }
-    public class CreateSideBySideRangeBarChartItem : BarButtonItem { }
-    public class CreateSideBySideStackedBar3DChartItem : BarButtonItem { }
-    public class CreateSideBySideStackedBarChartItem : BarButtonItem { }
-    public class CreateSpline3DChartItem : BarButtonItem { }
-    public class CreateSplineArea3DChartItem : BarButtonItem { }
-    public class CreateSplineAreaChartItem : BarButtonItem { }
-    public class CreateSplineChartItem : BarButtonItem { }
-    public class CreateStackedArea3DChartItem : BarButtonItem { }
-    public class CreateStackedAreaChartItem : BarButtonItem { }
-    public class CreateStackedBar3DChartItem : BarButtonItem { }
-    public class CreateStackedBarChartItem : BarButtonItem { }
-    public class CreateStackedLine3DChartItem : BarButtonItem { }
-    public class CreateStackedLineChartItem : BarButtonItem { }
-    public class CreateStackedSplineArea3DChartItem : BarButtonItem { }
-    public class CreateStackedSplineAreaChartItem : BarButtonItem { }
-    public class CreateStackedStepAreaChartItem : BarButtonItem { }
-    public class CreateStepArea3DChartItem : BarButtonItem { }
-    public class CreateStepAreaChartItem : BarButtonItem { }
-    public class CreateStepLine3DChartItem : BarButtonItem { }
-    public class CreateStepLineChartItem : BarButtonItem { }
-    public class CreateStockChartItem : BarButtonItem { }
-    public class CreateWaterfallChartItem : BarButtonItem { }
+    public class CreateRotatedBarChartItem : GalleryItem { }
+    public class CreateRotatedFullStackedBarChartItem : GalleryItem { }
+    public class CreateRotatedSideBySideFullStackedBarChartItem : GalleryItem { }
+    public class CreateRotatedSideBySideStackedBarChartItem : GalleryItem { }
+    public class CreateRotatedStackedBarChartItem : GalleryItem { }
+    public class CreateScatterLineChartItem : GalleryItem { }
+    public class CreateScatterPolarLineChartItem : GalleryItem { }
+    public class CreateScatterRadarLineChartItem : GalleryItem { }
+    public class CreateSideBySideFullStackedBar3DChartItem : GalleryItem { }
+    public class CreateSideBySideFullStackedBarChartItem : GalleryItem { }
+    public class CreateSideBySideGanttChartItem : GalleryItem { }
+    public class CreateSideBySideRangeBarChartItem : GalleryItem { }
+    public class CreateSideBySideStackedBar3DChartItem : GalleryItem { }
+    public class CreateSideBySideStackedBarChartItem : GalleryItem { }
+    public class CreateSpline3DChartItem : GalleryItem { }
+    public class CreateSplineArea3DChartItem : GalleryItem { }
+    public class CreateSplineAreaChartItem : GalleryItem { }
+    public class CreateSplineChartItem : GalleryItem { }
+    public class CreateStackedArea3DChartItem : GalleryItem { }
+    public class CreateStackedAreaChartItem : GalleryItem { }
+    public class CreateStackedBar3DChartItem : GalleryItem { }
+    public class CreateStackedBarChartItem : GalleryItem { }
+    public class CreateStackedLine3DChartItem : GalleryItem { }
+    public class CreateStackedLineChartItem : GalleryItem { }
+    public class CreateStackedSplineArea3DChartItem : GalleryItem { }
+    public class CreateStackedSplineAreaChartItem : GalleryItem { }
+    public class CreateStackedStepAreaChartItem : GalleryItem { }
+    public class CreateStepArea3DChartItem : GalleryItem { }
+    public class CreateStepAreaChartItem : GalleryItem { }
+    public class CreateStepLine3DChartItem : GalleryItem { }
+    public class CreateStepLineChartItem : GalleryItem { }
+    public class CreateStockChartItem : GalleryItem { }
+    public class CreateWaterfallChartItem : GalleryItem { }
     public class DrawFibonacciArcsIndicatorBarItem : BarButtonItem { }
     public class DrawFibonacciFansIndicatorBarItem : BarButtonItem { }
     public class DrawFibonacciRetracementIndicatorBarItem : BarButtonItem { }
@@ -180,9 +180,9 @@ namespace DevExpress.XtraCharts.UI
     public class RunDesignerChartItem : BarButtonItem { }
     public class SaveAsTemplateChartItem : BarButtonItem { }
     public class SelectAxisMeasureUnitBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class SelectAxisMeasureUnitRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class SelectAxisMeasureUnitRepositoryItemComboBox : RepositoryItemComboBox { }
     public class SelectPeriodBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class SelectPeriodRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class SelectPeriodRepositoryItemComboBox : RepositoryItemComboBox { }
     public class SelectSeriesBarItem : BarEditItem { public bool UseCommandCaption { get; set; } }
-    public class SelectSeriesRepositoryItemComboBox : RepositoryItem { public Control Control { get; set; } }
+    public class SelectSeriesRepositoryItemComboBox : RepositoryItemComboBox { }
 }

@@ -1,4 +1,4 @@
-// Stand-in for DevExpress (not served here): the list editors (ComboBoxEdit, ImageComboBoxEdit, LookUpEdit,
+// Stand-in for DevExpress (not served here): the list editors (ComboBoxEdit, LookUpEdit,
 // GridLookUpEdit, SearchLookUpEdit, CheckedComboBoxEdit). A lookup shows DisplayMember and holds ValueMember.
 using System;
 using System.Collections;
@@ -67,29 +67,12 @@ namespace DevExpress.XtraEditors.Repository
 {
     public class RepositoryItemComboBox : RepositoryItemPopupBase
     {
+        public override string EditorTypeName { get { return "ComboBoxEdit"; } }
         public RepositoryItemComboBox() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
         public ComboBoxItemCollection Items { get; } = new ComboBoxItemCollection();
         public int DropDownRows { get; set; } = 7;
         public bool Sorted { get; set; }
-        public bool CaseSensitiveSearch { get; set; }
         public bool AutoComplete { get; set; } = true;
-        public bool UseCtrlScroll { get; set; }
-        public bool HighlightedItemStyle { get; set; }
-    }
-
-    public class RepositoryItemImageComboBox : RepositoryItemComboBox
-    {
-        public RepositoryItemImageComboBox() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
-        public new ImageComboBoxItemCollection Items { get; } = new ImageComboBoxItemCollection();
-        public object SmallImages { get; set; }
-        public object LargeImages { get; set; }
-        public HorzAlignment GlyphAlignment { get; set; }
-
-        public override string GetDisplayText(object editValue)
-        {
-            var item = Items.Find(i => ListData.ValuesEqual(i.Value, editValue));
-            return item != null ? item.Description : base.GetDisplayText(editValue);
-        }
     }
 
     // The data side of a lookup: rows of DataSource, keyed by ValueMember and shown by DisplayMember.
@@ -117,9 +100,6 @@ namespace DevExpress.XtraEditors.Repository
         public BestFitMode BestFitMode { get; set; }
         public int BestFitRowCount { get; set; }
         public SearchMode SearchMode { get; set; }
-        public bool CaseSensitiveSearch { get; set; }
-        public int PopupWidth { get; set; }
-        public bool ThrowExceptionOnInvalidLookUpEditValueType { get; set; }
 
         void OnListChanged(object sender, ListChangedEventArgs e) { OnPropertiesChanged(); }
         protected virtual void OnDataSourceChanged() { }
@@ -138,7 +118,6 @@ namespace DevExpress.XtraEditors.Repository
         public object GetDataSourceRow(int index) { var rows = Rows; return index >= 0 && index < rows.Count ? rows[index] : null; }
         public object GetDataSourceValue(string fieldName, int rowIndex) { return ListData.GetValue(GetDataSourceRow(rowIndex), fieldName); }
         public object GetKeyValue(int rowIndex) { return ListData.GetValue(GetDataSourceRow(rowIndex), valueMember); }
-        public object GetDisplayValueByKeyValue(object keyValue) { return ListData.GetValue(GetDataSourceRowByKeyValue(keyValue), displayMember); }
 
         public object GetDataSourceRowByDisplayValue(object displayValue)
         {
@@ -162,12 +141,10 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemLookUpEdit : RepositoryItemLookUpEditBase
     {
         public LookUpColumnInfoCollection Columns { get; } = new LookUpColumnInfoCollection();
-        public bool ShowHeader { get; set; } = true;
         public bool ShowFooter { get; set; } = true;
         public bool ShowLines { get; set; } = true;
         public HeaderClickMode HeaderClickMode { get; set; }
         public int AutoSearchColumnIndex { get; set; }
-        public string SortColumnIndex { get; set; }
 
         public void PopulateColumns()
         {
@@ -180,21 +157,37 @@ namespace DevExpress.XtraEditors.Repository
         protected override void OnDataSourceChanged() { if (Columns.Count == 0) PopulateColumns(); }
     }
 
-    // Lookups whose drop-down is a grid view; the list shows the DisplayMember column.
+    // Lookups whose drop-down is a grid: View shows the data source's rows in a grid control of its own,
+    // bound as soon as the data source is set, so that the view's columns are there to be set up.
     public class RepositoryItemGridLookUpEditBase : RepositoryItemLookUpEditBase
     {
         DevExpress.XtraGrid.Views.Grid.GridView view;
-        public DevExpress.XtraGrid.Views.Grid.GridView View { get { return view ?? (view = new DevExpress.XtraGrid.Views.Grid.GridView()); } set { view = value; } }
+        DevExpress.XtraGrid.GridControl grid;
+
+        public DevExpress.XtraGrid.Views.Grid.GridView View
+        {
+            get { return view ?? (view = new DevExpress.XtraGrid.Views.Grid.GridView()); }
+            set { view = value; if (grid != null) { grid.MainView = View; grid.DataSource = DataSource; } }
+        }
         public DevExpress.XtraGrid.Views.Grid.GridView PopupView { get { return View; } set { View = value; } }
-        public void PopulateViewColumns() { }
+        public void PopulateViewColumns() { View.PopulateColumns(); }
+
+        internal DevExpress.XtraGrid.GridControl PopupGrid
+        {
+            get
+            {
+                if (grid == null) { grid = new DevExpress.XtraGrid.GridControl(); grid.MainView = View; grid.DataSource = DataSource; }
+                return grid;
+            }
+        }
+
+        protected override void OnDataSourceChanged() { PopupGrid.DataSource = DataSource; }
     }
 
     public class RepositoryItemGridLookUpEdit : RepositoryItemGridLookUpEditBase { }
 
     public class RepositoryItemSearchLookUpEdit : RepositoryItemGridLookUpEditBase
     {
-        public bool ShowClearButton { get; set; } = true;
-        public bool ShowAddNewButton { get; set; }
     }
 
     public class RepositoryItemCheckedComboBoxEdit : RepositoryItemPopupBase
@@ -207,8 +200,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool SelectAllItemVisible { get; set; } = true;
         public bool AllowMultiSelect { get; set; }
         public int DropDownRows { get; set; } = 7;
-        public bool IncrementalSearch { get; set; }
-        public Type EditValueType { get; set; }
 
         public object DataSource { get { return dataSource; } set { dataSource = value; ReloadItems(); } }
         public string DisplayMember { get { return displayMember; } set { displayMember = value ?? ""; ReloadItems(); } }
@@ -330,15 +321,6 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class ImageComboBoxEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemImageComboBox(); }
-        public new RepositoryItemImageComboBox Properties { get { return (RepositoryItemImageComboBox)base.Properties; } }
-        protected override IList ItemList { get { return Properties.Items; } }
-        protected override object ItemValue(object item) { return ((ImageComboBoxItem)item).Value; }
-        protected override string ItemText(object item) { return ((ImageComboBoxItem)item).Description; }
-    }
-
     // The lookups: the text shows the DisplayMember of the row whose ValueMember is the value.
     public class LookUpEditBase : PopupBaseEdit
     {
@@ -380,7 +362,7 @@ namespace DevExpress.XtraEditors
         {
             var p = Properties;
             int rows = Math.Min(Math.Max(p.DropDownRows, 7), Math.Max(p.RowCount, 1));
-            list = ListData.CreateListBox(rows, Math.Max(Width, p.PopupWidth), Font);
+            list = ListData.CreateListBox(rows, Width, Font);
             list.Click += (s, e) => ClosePopup(true);
             list.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) ClosePopup(true); else if (e.KeyCode == Keys.Escape) CancelPopup(); };
             FillList("");
@@ -441,10 +423,47 @@ namespace DevExpress.XtraEditors
         public new RepositoryItemLookUpEdit Properties { get { return (RepositoryItemLookUpEdit)base.Properties; } }
     }
 
+    // The drop-down is the item's grid; a click or Enter on a row picks its ValueMember.
     public class GridLookUpEditBase : LookUpEditBase
     {
+        DevExpress.XtraGrid.GridControl hooked;
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemGridLookUpEditBase(); }
         public new RepositoryItemGridLookUpEditBase Properties { get { return (RepositoryItemGridLookUpEditBase)base.Properties; } }
+        // The grid belongs to the item and serves the next drop-down too.
+        protected override void ReleasePopupControl(Control content) { Properties.PopupGrid.Parent = null; content.Dispose(); }
+
+        protected override Control CreatePopupControl()
+        {
+            var p = Properties;
+            var grid = p.PopupGrid;
+            grid.Dock = DockStyle.Fill;
+            if (hooked != grid)
+            {
+                hooked = grid;
+                grid.Click += (s, e) => { if (IsPopupOpen) ClosePopup(true); };
+                grid.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) ClosePopup(true); else if (e.KeyCode == Keys.Escape) CancelPopup(); };
+            }
+            var view = p.View;
+            for (int h = 0; h < view.DataRowCount; h++)
+                if (ListData.ValuesEqual(view.GetRowCellValue(h, p.ValueMember), EditValue)) { view.FocusedRowHandle = h; break; }
+            var panel = new Panel { Size = new Size(Math.Max(Width, 400), 260) };
+            panel.Controls.Add(grid);
+            if (ShowsFilter)
+            {
+                var filter = new TextBox { Dock = DockStyle.Top, Text = view.FindFilterText ?? "" };
+                filter.TextChanged += (s, e) => view.ApplyFindFilter(filter.Text);
+                filter.KeyDown += (s, e) => { if (e.KeyCode == Keys.Down) grid.Focus(); else if (e.KeyCode == Keys.Enter) ClosePopup(true); else if (e.KeyCode == Keys.Escape) CancelPopup(); };
+                panel.Controls.Add(filter);
+            }
+            return panel;
+        }
+
+        protected override object GetPopupValue()
+        {
+            var view = Properties.View;
+            int h = view.FocusedRowHandle;
+            return h >= 0 && h < view.DataRowCount ? view.GetRowCellValue(h, Properties.ValueMember) : EditValue;
+        }
     }
 
     public class GridLookUpEdit : GridLookUpEditBase

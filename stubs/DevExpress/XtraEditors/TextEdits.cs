@@ -25,7 +25,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool BeepOnError { get { return Mask.BeepOnError; } set { Mask.BeepOnError = value; } }
         public string NullValuePrompt { get; set; }
         public bool NullValuePromptShowForEmptyValue { get; set; }
-        public bool HideSelection { get; set; } = true;
 
         public override string GetDisplayText(object editValue)
         {
@@ -41,26 +40,17 @@ namespace DevExpress.XtraEditors.Repository
         public RepositoryItemButtonEdit() { Buttons.CollectionChanged += (s, e) => OnPropertiesChanged(); }
         public EditorButtonCollection Buttons { get; } = new EditorButtonCollection();
         public TextEditStyles TextEditStyle { get { return textEditStyle; } set { textEditStyle = value; OnPropertiesChanged(); } }
-        public event ButtonPressedEventHandler ButtonClick;
-        internal void RaiseButtonClick(object sender, ButtonPressedEventArgs e) { ButtonClick?.Invoke(sender, e); }
     }
 
     public class RepositoryItemPopupBase : RepositoryItemButtonEdit
     {
-        public RepositoryItemPopupBase() { Buttons.Add(new EditorButton(ButtonPredefines.Combo)); }
         public bool PopupSizeable { get; set; }
-        public bool ShowPopupCloseButton { get; set; }
         public bool AllowDropDownWhenReadOnly { get; set; }
-        public bool ImmediatePopup { get; set; }
-        public Size PopupFormSize { get; set; }
-        public Size PopupFormMinSize { get; set; }
         public int PopupFormWidth { get; set; }
         public event CloseUpEventHandler CloseUp;
         public event EventHandler Popup;
-        public event CancelEventHandler QueryPopUp;
         internal void RaiseCloseUp(object sender, CloseUpEventArgs e) { CloseUp?.Invoke(sender, e); }
         internal void RaisePopup(object sender) { Popup?.Invoke(sender, EventArgs.Empty); }
-        internal void RaiseQueryPopUp(object sender, CancelEventArgs e) { QueryPopUp?.Invoke(sender, e); }
     }
 
     public class RepositoryItemMemoEdit : RepositoryItemTextEdit
@@ -69,7 +59,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool WordWrap { get; set; } = true;
         public bool AcceptsReturn { get; set; } = true;
         public bool AcceptsTab { get; set; }
-        public int LinesCount { get; set; }
     }
 
     public class RepositoryItemMemoExEdit : RepositoryItemPopupBase
@@ -81,12 +70,10 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemSpinEdit : RepositoryItemButtonEdit
     {
-        public RepositoryItemSpinEdit() { Mask.MaskType = MaskType.Numeric; Mask.EditMask = "N00"; Buttons.Clear(); }
+        public RepositoryItemSpinEdit() { Mask.MaskType = MaskType.Numeric; Mask.EditMask = "N00"; }
         public decimal MinValue { get; set; }
         public decimal MaxValue { get; set; }
         public decimal Increment { get; set; } = 1m;
-        public bool IsFloatValue { get; set; } = true;
-        public bool AllowNullInputValue { get; set; }
 
         public decimal Clamp(decimal v)
         {
@@ -105,9 +92,7 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemTimeEdit : RepositoryItemButtonEdit
     {
         public RepositoryItemTimeEdit() { Mask.MaskType = MaskType.DateTime; Mask.EditMask = "T"; }
-        public TimeEditStyle TimeEditStyle { get; set; }
     }
-    public enum TimeEditStyle { SpinButtons, TouchUI }
 
     public class RepositoryItemDateEdit : RepositoryItemPopupBase
     {
@@ -122,35 +107,19 @@ namespace DevExpress.XtraEditors.Repository
         public DateTime MinValue { get; set; } = DateTime.MinValue;
         public DateTime MaxValue { get; set; } = DateTime.MinValue;
         public DateTime NullDate { get; set; } = DateTime.MinValue;
-        public bool ShowClear { get; set; } = true;
-        public bool ShowToday { get; set; } = true;
     }
 
     public class RepositoryItemColorEdit : RepositoryItemPopupBase
     {
         public bool ShowCustomColors { get; set; } = true;
-        public bool ShowSystemColors { get; set; } = true;
-        public bool ShowWebColors { get; set; } = true;
         public bool StoreColorAsInteger { get; set; }
     }
 
     public class RepositoryItemHyperLinkEdit : RepositoryItemButtonEdit
     {
-        public RepositoryItemHyperLinkEdit() { Buttons.Clear(); }
         public string Caption { get; set; }
-        public bool SingleClick { get; set; }
-        public Color LinkColor { get; set; } = Color.Blue;
-        public event OpenLinkEventHandler OpenLink;
-        internal void RaiseOpenLink(object sender, OpenLinkEventArgs e) { OpenLink?.Invoke(sender, e); }
     }
 
-    public class OpenLinkEventArgs : EventArgs
-    {
-        public OpenLinkEventArgs(object editValue) { EditValue = editValue; }
-        public object EditValue { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void OpenLinkEventHandler(object sender, OpenLinkEventArgs e);
 }
 
 namespace DevExpress.XtraEditors
@@ -226,7 +195,7 @@ namespace DevExpress.XtraEditors
         protected void SetBoxText(string text)
         {
             updatingBox = true;
-            try { Box.Text = text ?? ""; }
+            try { Box.Text = text ?? ""; if (!Box.Focused && Box.IsHandleCreated) { Box.Select(0, 0); Box.ScrollToCaret(); } }
             finally { updatingBox = false; }
         }
 
@@ -317,7 +286,6 @@ namespace DevExpress.XtraEditors
     public class ButtonEdit : TextEdit
     {
         readonly FlowLayoutPanel buttonPanel = new FlowLayoutPanel { Dock = DockStyle.Right, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink, WrapContents = false, Margin = Padding.Empty, Padding = Padding.Empty };
-        public event ButtonPressedEventHandler ButtonClick;
 
         public ButtonEdit() { Controls.Add(buttonPanel); BuildButtons(); }
 
@@ -334,57 +302,90 @@ namespace DevExpress.XtraEditors
         {
             switch (b.Kind)
             {
-                case ButtonPredefines.Combo: case ButtonPredefines.DropDown: case ButtonPredefines.Down: return "\u25BE";
-                case ButtonPredefines.Up: return "\u25B4";
                 case ButtonPredefines.Clear: case ButtonPredefines.Delete: case ButtonPredefines.Close: return "\u00D7";
-                case ButtonPredefines.Plus: case ButtonPredefines.SpinUp: return "+";
-                case ButtonPredefines.Minus: case ButtonPredefines.SpinDown: return "\u2212";
+                case ButtonPredefines.Plus: return "+";
+                case ButtonPredefines.Minus: return "\u2212";
                 case ButtonPredefines.Glyph: return b.Caption;
                 case ButtonPredefines.OK: return "OK";
                 default: return "\u2026";
             }
         }
 
+        // The buttons shown: the editor's own, or its kind's default when it has none.
+        protected virtual System.Collections.Generic.IList<EditorButton> ShownButtons { get { return Properties.Buttons.Count > 0 ? Properties.Buttons : (System.Collections.Generic.IList<EditorButton>)new[] { new EditorButton(DefaultButtonKind) }; } }
+        protected virtual ButtonPredefines DefaultButtonKind { get { return ButtonPredefines.Ellipsis; } }
+        // Spin editors put their two buttons one above the other.
+        protected virtual bool StackButtons { get { return false; } }
+
         int builtFor = -1;
         void BuildButtons()
         {
             if (buttonPanel == null || !(base.Properties is RepositoryItemButtonEdit p)) return;
-            int key = p.Buttons.Count * 31 + (p.ReadOnly ? 1 : 0);
-            foreach (var b in p.Buttons) key = key * 17 + (b.Visible ? (int)b.Kind + 2 : 1);
+            var buttons = ShownButtons;
+            int key = buttons.Count * 31 + (p.ReadOnly ? 1 : 0);
+            foreach (var b in buttons) key = key * 17 + (b.Visible ? (int)b.Kind + 2 : 1);
             if (key == builtFor) return;
             builtFor = key;
             buttonPanel.Controls.Clear();
-            foreach (var eb in p.Buttons)
+            buttonPanel.FlowDirection = StackButtons ? FlowDirection.TopDown : FlowDirection.LeftToRight;
+            foreach (var eb in buttons)
             {
                 if (!eb.Visible) continue;
-                var btn = new Button { Text = ButtonText(eb), Image = eb.Image, Width = eb.Width > 0 ? eb.Width : 18, Dock = DockStyle.None, Margin = Padding.Empty, TabStop = false, Enabled = eb.Enabled, FlatStyle = FlatStyle.Flat, Padding = Padding.Empty };
-                btn.FlatAppearance.BorderSize = 1;
-                btn.Height = Math.Max(Height, 18);
+                var btn = new EditButtonControl { Kind = eb.Kind, Text = ButtonText(eb), Image = eb.Image, Width = eb.Width > 0 ? eb.Width : StackButtons ? 16 : 18, Margin = Padding.Empty, Enabled = eb.Enabled };
                 var captured = eb;
                 btn.Click += (s, e) => PerformClick(captured);
                 buttonPanel.Controls.Add(btn);
             }
+            SizeButtons();
+        }
+
+        void SizeButtons()
+        {
+            int n = buttonPanel.Controls.Count;
+            foreach (Control c in buttonPanel.Controls) c.Height = StackButtons && n > 0 ? Math.Max(Height / n, 6) : Math.Max(Height, 18);
         }
 
         protected override void OnSizeChanged(EventArgs e)
         {
             base.OnSizeChanged(e);
-            if (buttonPanel != null) foreach (Control c in buttonPanel.Controls) c.Height = Height;
+            if (buttonPanel != null) SizeButtons();
         }
 
-        // Raises ButtonClick and does what the button's kind asks.
+        // Does what the button's kind asks.
         public void PerformClick(EditorButton button)
         {
-            if (button == null || !Enabled) return;
-            var e = new ButtonPressedEventArgs(button);
-            ButtonClick?.Invoke(this, e);
-            Properties.RaiseButtonClick(this, e);
-            OnButtonPressed(button);
+            if (button != null && Enabled) OnButtonPressed(button);
         }
 
         protected virtual void OnButtonPressed(EditorButton button)
         {
             if ((button.Kind == ButtonPredefines.Clear || button.Kind == ButtonPredefines.Delete) && !ReadOnly) EditValue = null;
+        }
+    }
+
+    // A painted editor button: arrows for drop-down and spin kinds, its text otherwise.
+    internal class EditButtonControl : Control
+    {
+        bool pressed;
+        public EditButtonControl() { SetStyle(ControlStyles.Selectable, false); SetStyle(ControlStyles.OptimizedDoubleBuffer | ControlStyles.AllPaintingInWmPaint | ControlStyles.ResizeRedraw, true); }
+        public ButtonPredefines Kind { get; set; }
+        public Image Image { get; set; }
+        protected override void OnMouseDown(MouseEventArgs e) { pressed = true; Invalidate(); base.OnMouseDown(e); }
+        protected override void OnMouseUp(MouseEventArgs e) { pressed = false; Invalidate(); base.OnMouseUp(e); }
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            var r = ClientRectangle;
+            if (r.Width <= 0 || r.Height <= 0) return;
+            var state = !Enabled ? ButtonState.Inactive : pressed ? ButtonState.Pushed : ButtonState.Normal;
+            switch (Kind)
+            {
+                case ButtonPredefines.Combo: case ButtonPredefines.DropDown: case ButtonPredefines.Down: ControlPaint.DrawComboButton(e.Graphics, r, state); return;
+                case ButtonPredefines.SpinUp: case ButtonPredefines.Up: ControlPaint.DrawScrollButton(e.Graphics, r, ScrollButton.Up, state); return;
+                case ButtonPredefines.SpinDown: ControlPaint.DrawScrollButton(e.Graphics, r, ScrollButton.Down, state); return;
+            }
+            ControlPaint.DrawButton(e.Graphics, r, state);
+            if (Image != null) e.Graphics.DrawImage(Image, r.Left + (r.Width - Image.Width) / 2, r.Top + (r.Height - Image.Height) / 2, Image.Width, Image.Height);
+            else TextRenderer.DrawText(e.Graphics, Text, Font, r, Enabled ? ForeColor : SystemColors.GrayText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
         }
     }
 
@@ -395,28 +396,25 @@ namespace DevExpress.XtraEditors
         bool closing;
 
         public event EventHandler Popup;
-        public event CancelEventHandler QueryPopUp;
         public event CloseUpEventHandler CloseUp;
-        public event ClosedEventHandler Closed;
 
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPopupBase(); }
         public new RepositoryItemPopupBase Properties { get { return (RepositoryItemPopupBase)base.Properties; } }
         public bool IsPopupOpen { get { return dropDown != null && dropDown.Visible; } }
         protected override bool ShowsNullText { get { return true; } }
+        protected override ButtonPredefines DefaultButtonKind { get { return ButtonPredefines.Combo; } }
 
         // The control shown in the drop-down, or null when there is none.
         protected virtual Control CreatePopupControl() { return null; }
         // The value the drop-down holds when it closes.
         protected virtual object GetPopupValue() { return EditValue; }
         protected virtual bool AcceptOnOutsideClose { get { return false; } }
+        // Frees the drop-down's control when the drop-down closes.
+        protected virtual void ReleasePopupControl(Control content) { content.Dispose(); }
 
         public virtual void ShowPopup()
         {
             if (IsPopupOpen || !Enabled || (ReadOnly && !Properties.AllowDropDownWhenReadOnly)) return;
-            var q = new CancelEventArgs();
-            QueryPopUp?.Invoke(this, q);
-            Properties.RaiseQueryPopUp(this, q);
-            if (q.Cancel) return;
             var content = CreatePopupControl();
             if (content == null) return;
             if (Properties.PopupFormWidth > 0) content.Width = Properties.PopupFormWidth;
@@ -424,7 +422,7 @@ namespace DevExpress.XtraEditors
             var host = new ToolStripControlHost(content) { Margin = Padding.Empty, Padding = Padding.Empty, AutoSize = false, Size = content.Size };
             dropDown = new ToolStripDropDown { Padding = Padding.Empty, AutoSize = true };
             dropDown.Items.Add(host);
-            dropDown.Closed += (s, e) => { if (!closing) FinishPopup(AcceptOnOutsideClose, PopupCloseMode.Normal); };
+            dropDown.Closed += (s, e) => { if (!closing) FinishPopup(AcceptOnOutsideClose); };
             Popup?.Invoke(this, EventArgs.Empty);
             Properties.RaisePopup(this);
             dropDown.Show(this, new Point(0, Height));
@@ -440,19 +438,21 @@ namespace DevExpress.XtraEditors
             closing = true;
             try { dropDown.Close(); }
             finally { closing = false; }
-            FinishPopup(accept, accept ? PopupCloseMode.Normal : PopupCloseMode.Cancel);
+            FinishPopup(accept);
         }
 
-        void FinishPopup(bool accept, PopupCloseMode mode)
+        void FinishPopup(bool accept)
         {
             var dd = dropDown;
             if (dd == null) return;
             dropDown = null;
-            var e = new CloseUpEventArgs(GetPopupValue(), accept, mode);
+            var e = new CloseUpEventArgs(GetPopupValue(), accept);
             CloseUp?.Invoke(this, e);
             Properties.RaiseCloseUp(this, e);
             if (e.AcceptValue && !ReadOnly) EditValue = e.Value;
-            Closed?.Invoke(this, new ClosedEventArgs(mode));
+            var host = dd.Items.Count > 0 ? dd.Items[0] as ToolStripControlHost : null;
+            dd.Items.Clear();
+            if (host?.Control != null) ReleasePopupControl(host.Control);
             dd.Dispose();
             if (CanFocus) Box.Focus();
         }
@@ -525,13 +525,20 @@ namespace DevExpress.XtraEditors
         protected override object ConvertEditValue(object value)
         {
             if (IsNull(value)) return Properties.AllowNullInput == DefaultBoolean.True ? value : (object)Properties.Clamp(0m);
-            if (value is string s) { value = base.ConvertEditValue(s); if (value is string) return EditValue; }
+            if (value is string s)
+            {
+                value = base.ConvertEditValue(s);
+                if (value is string)
+                {
+                    if (!decimal.TryParse(s, NumberStyles.Number, CultureInfo.CurrentCulture, out decimal d) && !decimal.TryParse(s, NumberStyles.Number, CultureInfo.InvariantCulture, out d)) return EditValue;
+                    value = d;
+                }
+            }
             try { return Properties.Clamp(Convert.ToDecimal(value, CultureInfo.CurrentCulture)); }
             catch (FormatException) { return EditValue; }
             catch (InvalidCastException) { return EditValue; }
         }
 
-        protected override string ButtonText(EditorButton b) { return b.Kind == ButtonPredefines.SpinDown ? "\u25BE" : "\u25B4"; }
 
         protected override void OnButtonPressed(EditorButton button)
         {
@@ -553,17 +560,8 @@ namespace DevExpress.XtraEditors
         }
 
         // A spin edit shows an up and a down button, whatever button the designer gave it.
-        bool fixingButtons;
-        protected override void OnPropertiesChanged(object sender, EventArgs e)
-        {
-            if (!fixingButtons && base.Properties is RepositoryItemSpinEdit p && (p.Buttons.Count != 2 || p.Buttons[0].Kind != ButtonPredefines.SpinUp))
-            {
-                fixingButtons = true;
-                try { p.Buttons.Clear(); p.Buttons.AddRange(new[] { new EditorButton(ButtonPredefines.SpinUp), new EditorButton(ButtonPredefines.SpinDown) }); }
-                finally { fixingButtons = false; }
-            }
-            base.OnPropertiesChanged(sender, e);
-        }
+        protected override System.Collections.Generic.IList<EditorButton> ShownButtons { get { return new[] { new EditorButton(ButtonPredefines.SpinUp), new EditorButton(ButtonPredefines.SpinDown) }; } }
+        protected override bool StackButtons { get { return true; } }
     }
 
     public class CalcEdit : PopupBaseEdit
@@ -616,7 +614,6 @@ namespace DevExpress.XtraEditors
 
     public class TimeEdit : ButtonEdit
     {
-        public TimeEdit() { Properties.Buttons.Clear(); }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemTimeEdit(); }
         public new RepositoryItemTimeEdit Properties { get { return (RepositoryItemTimeEdit)base.Properties; } }
         public DateTime Time { get { return EditValue is DateTime d ? d : EditValue is TimeSpan t ? DateTime.Today + t : DateTime.MinValue; } set { EditValue = value; } }
@@ -625,6 +622,16 @@ namespace DevExpress.XtraEditors
             if (value is TimeSpan t) return DateTime.Today + t;
             if (value is string s) { value = base.ConvertEditValue(s); return value is string ? EditValue : value; }
             return value;
+        }
+
+        // Up and down change the time by a minute.
+        protected override System.Collections.Generic.IList<EditorButton> ShownButtons { get { return new[] { new EditorButton(ButtonPredefines.SpinUp), new EditorButton(ButtonPredefines.SpinDown) }; } }
+        protected override bool StackButtons { get { return true; } }
+        protected override void OnButtonPressed(EditorButton button)
+        {
+            if (ReadOnly) return;
+            var t = EditValue is DateTime d ? d : DateTime.Today;
+            Time = t.AddMinutes(button.Kind == ButtonPredefines.SpinDown ? -1 : 1);
         }
     }
 
@@ -671,15 +678,10 @@ namespace DevExpress.XtraEditors
         }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemHyperLinkEdit(); }
         public new RepositoryItemHyperLinkEdit Properties { get { return (RepositoryItemHyperLinkEdit)base.Properties; } }
-        public event OpenLinkEventHandler OpenLink;
-
         public void ShowBrowser()
         {
-            var e = new OpenLinkEventArgs(EditValue);
-            OpenLink?.Invoke(this, e);
-            Properties.RaiseOpenLink(this, e);
-            string link = Convert.ToString(e.EditValue);
-            if (e.Handled || string.IsNullOrEmpty(link)) return;
+            string link = Convert.ToString(EditValue);
+            if (string.IsNullOrEmpty(link)) return;
             try { System.Diagnostics.Process.Start(link); }
             catch (Exception ex) when (ex is Win32Exception || ex is InvalidOperationException || ex is System.IO.FileNotFoundException) { }
         }
