@@ -1,7 +1,8 @@
 // Stand-in for OLE DB / Access (System.Data.OleDb): the same classes under their bare names, in the
 // global namespace, so that the program's unqualified names bind here ahead of Imports System.Data.OleDb.
 // Each derives from its namespace OleDb class, and the stand-in itself creates these, so a value
-// typed by either name is one object.
+// typed by either name is one object. A command's Connection and an adapter's SelectCommand are read
+// back in the bare types, as the libraries that hold them under those names expect.
 
 public class OleDbConnection : OleDb.OleDbConnection
 {
@@ -35,6 +36,12 @@ public class OleDbCommand : OleDb.OleDbCommand
         : base(commandText, connection, transaction)
     {
     }
+
+    public new OleDbConnection Connection
+    {
+        get { return (OleDbConnection)base.Connection; }
+        set { base.Connection = value; }
+    }
 }
 
 public class OleDbDataReader : OleDb.OleDbDataReader
@@ -64,6 +71,12 @@ public class OleDbDataAdapter : OleDb.OleDbDataAdapter
     public OleDbDataAdapter(string selectCommandText, string selectConnectionString)
         : base(selectCommandText, selectConnectionString)
     {
+    }
+
+    public new OleDbCommand SelectCommand
+    {
+        get { return (OleDbCommand)base.SelectCommand; }
+        set { base.SelectCommand = value; }
     }
 }
 

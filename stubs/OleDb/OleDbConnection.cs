@@ -29,7 +29,18 @@ namespace OleDb
             set { _connectionString = value ?? string.Empty; }
         }
 
-        /// <summary>The file named by Data Source; Provider and the Jet/ACE options have no meaning here.</summary>
+        /// <summary>The provider named by the connection string, for the program to read; SQLite serves every one.</summary>
+        public string Provider
+        {
+            get
+            {
+                var builder = new DbConnectionStringBuilder { ConnectionString = _connectionString };
+                object provider;
+                return builder.TryGetValue("Provider", out provider) ? provider.ToString() : string.Empty;
+            }
+        }
+
+        /// <summary>The file named by Data Source; the Jet/ACE options have no meaning here.</summary>
         public override string DataSource
         {
             get

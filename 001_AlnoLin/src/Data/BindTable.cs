@@ -47,7 +47,7 @@ namespace AlnoLin.Data
 			return new BindTable(stBindTableName, new SqlReadAdapter(stSelectText, pm_SqlSrvCnn));
 		}
 
-		public static BindTable CreateBindTable(string stBindTableName, string stSelectText, System.Data.OleDb.OleDbConnection pm_OleDbCnn)
+		public static BindTable CreateBindTable(string stBindTableName, string stSelectText, global::OleDbConnection pm_OleDbCnn)
 		{
 			return new BindTable(stBindTableName, new OleDbReadAdapter(stSelectText, pm_OleDbCnn));
 		}

@@ -128,7 +128,7 @@ namespace AlnoLin.Data.OleDb
 		/// <summary>
 		/// Ορίζει την <see cref="OleDbTransaction"/>. 
 		/// </summary>
-		public object SetTransaction { set { this.Transaction = (System.Data.OleDb.OleDbTransaction) value; } }
+		public object SetTransaction { set { this.Transaction = (global::OleDbTransaction) value; } }
 
 		/// <summary>
 		/// Επιστρέφει την <see cref="OleDbTransaction"/>. 
@@ -187,7 +187,7 @@ namespace AlnoLin.Data.OleDb
 		/// <summary>
 		///Επιστρέφει ή ορίζει την <see cref="OleDbConnection"/>.
 		/// </summary>
-		public System.Data.OleDb.OleDbConnection Connection
+		public global::OleDbConnection Connection
 		{
 			get { return roOleDbDataAdapt.SelectCommand.Connection; }
 			set { roOleDbDataAdapt.SelectCommand.Connection = value; }
