@@ -23,7 +23,6 @@ Partial Public NotInheritable Class ReportBuilderForm
     Friend WithEvents _textSearch As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelSearch As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelTitle As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents _buttonCancel As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _buttonRun As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _buttonClose As DevExpress.XtraEditors.SimpleButton

@@ -14,130 +14,130 @@ Partial Public NotInheritable Class ReportDesignerForm
         Dim xrDesignPanelListener6 As DevExpress.XtraReports.UserDesigner.XRDesignPanelListener = New DevExpress.XtraReports.UserDesigner.XRDesignPanelListener()
         Dim xrDesignPanelListener7 As DevExpress.XtraReports.UserDesigner.XRDesignPanelListener = New DevExpress.XtraReports.UserDesigner.XRDesignPanelListener()
         Dim xrDesignPanelListener8 As DevExpress.XtraReports.UserDesigner.XRDesignPanelListener = New DevExpress.XtraReports.UserDesigner.XRDesignPanelListener()
-        MainBar(New DevExpress.XtraBars.Bar())
-        DesignBarManager(New DevExpress.XtraReports.UserDesigner.XRDesignBarManager(Me._components))
-        DesignToolbar(New DevExpress.XtraReports.UserDesigner.DesignBar())
-        FileMenu(New DevExpress.XtraBars.BarSubItem())
-        NewReportItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        OpenReportItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SaveReportItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SaveFileItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        PrintPreviewItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        PrintItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        UndoItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        RedoItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        EditMenu(New DevExpress.XtraBars.BarSubItem())
-        CutItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        RedoActionItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        PasteItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        DeleteItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SelectAllItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        FindItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ReplaceItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        InsertMenu(New DevExpress.XtraBars.BarSubItem())
-        TabButtonsList(New DevExpress.XtraReports.UserDesigner.BarReportTabButtonsListItem())
-        ViewMenu(New DevExpress.XtraBars.BarSubItem())
-        ToolbarsList(New DevExpress.XtraReports.UserDesigner.XRBarToolbarsListItem())
-        FormatMenu(New DevExpress.XtraBars.BarSubItem())
-        DockPanelsList(New DevExpress.XtraReports.UserDesigner.BarDockPanelsListItem())
-        ToolsMenu(New DevExpress.XtraBars.BarSubItem())
-        ForeColorItem(New DevExpress.XtraReports.UserDesigner.CommandColorBarItem())
-        BackColorItem(New DevExpress.XtraReports.UserDesigner.CommandColorBarItem())
-        AlignMenu(New DevExpress.XtraBars.BarSubItem())
-        BoldItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        AlignRightItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        AlignTopItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SizeMenu(New DevExpress.XtraBars.BarSubItem())
-        SameWidthItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SameHeightItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SameSizeItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        CenterItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ArrangeMenu(New DevExpress.XtraBars.BarSubItem())
-        BringToFrontItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        AlignCentersItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        AlignRightsItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        UngroupItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        LockItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        UnlockItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        AlignToGridItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        WindowMenu(New DevExpress.XtraBars.BarSubItem())
-        SizeToWidthItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ZoomOutItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ShowGridItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SnapToGridItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        HelpMenu(New DevExpress.XtraBars.BarSubItem())
-        HorizontalEqualItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        HelpItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ContentsItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SearchItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ReportMenu(New DevExpress.XtraBars.BarSubItem())
-        PreviewItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        RunItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        VerticalDecreaseItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        PageSetupItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        DataMenu(New DevExpress.XtraBars.BarSubItem())
-        BindingItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        CenterVerticallyItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ToolsSubMenu(New DevExpress.XtraBars.BarSubItem())
-        OrderFrontItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        CustomizeItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        LayoutMenu(New DevExpress.XtraBars.BarSubItem())
-        ShowRulerCheck(New DevExpress.XtraReports.UserDesigner.CommandBarCheckItem())
-        CascadeItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        ShowGuidesItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SnapLinesItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        MdiChildrenList(New DevExpress.XtraBars.BarMdiChildrenListItem())
-        PropertiesBar(New DevExpress.XtraReports.UserDesigner.DesignBar())
-        ToolboxBar(New DevExpress.XtraReports.UserDesigner.DesignBar())
-        FontNameEdit(New DevExpress.XtraBars.BarEditItem())
-        RecentlyUsedFontsCombo(New DevExpress.XtraReports.UserDesigner.RecentlyUsedItemsComboBox())
-        FontSizeEdit(New DevExpress.XtraBars.BarEditItem())
-        SetRepositoryComboBox(New DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox())
-        LayoutToolbar(New DevExpress.XtraReports.UserDesigner.DesignBar())
-        SetSecondaryBar(New DevExpress.XtraReports.UserDesigner.DesignBar())
-        SetStatusItem(New DevExpress.XtraBars.BarStaticItem())
-        SetStatusBar(New DevExpress.XtraBars.Bar())
-        SetBarCommandItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SetZoomBarItem(New DevExpress.XtraReports.UserDesigner.XRZoomBarEditItem())
-        SetSecondRepositoryComboBox(New DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox())
-        ZoomInItem(New DevExpress.XtraReports.UserDesigner.CommandBarItem())
-        SetTopDockControl(New DevExpress.XtraBars.BarDockControl())
-        SetBottomDockControl(New DevExpress.XtraBars.BarDockControl())
-        SetLeftDockControl(New DevExpress.XtraBars.BarDockControl())
-        SetRightDockControl(New DevExpress.XtraBars.BarDockControl())
-        SetDockManager(New DevExpress.XtraReports.UserDesigner.XRDesignDockManager(Me._components))
-        SetSecondDockPanel(New DevExpress.XtraBars.Docking.DockPanel())
-        SetThirdDockPanel(New DevExpress.XtraBars.Docking.DockPanel())
-        SetReportExplorerPanel(New DevExpress.XtraReports.UserDesigner.ReportExplorerDockPanel())
-        SetThirdDesignContainer(New DevExpress.XtraReports.UserDesigner.DesignControlContainer())
-        SetFieldListPanel(New DevExpress.XtraReports.UserDesigner.FieldListDockPanel())
-        SetFourthDesignContainer(New DevExpress.XtraReports.UserDesigner.DesignControlContainer())
-        SetFourthDockPanel(New DevExpress.XtraBars.Docking.DockPanel())
-        SetPropertyGridPanel(New DevExpress.XtraReports.UserDesigner.PropertyGridDockPanel())
-        SetFifthDesignContainer(New DevExpress.XtraReports.UserDesigner.DesignControlContainer())
-        SetReportGalleryPanel(New DevExpress.XtraReports.UserDesigner.ReportGalleryDockPanel())
-        SetSixthDesignContainer(New DevExpress.XtraReports.UserDesigner.DesignControlContainer())
-        SetFirstDockPanel(New DevExpress.XtraBars.Docking.DockPanel())
-        SetGroupAndSortPanel(New DevExpress.XtraReports.UserDesigner.GroupAndSortDockPanel())
-        SetDesignContainer(New DevExpress.XtraReports.UserDesigner.DesignControlContainer())
-        SetErrorListPanel(New DevExpress.XtraReports.UserDesigner.ErrorListDockPanel())
-        SetSecondDesignContainer(New DevExpress.XtraReports.UserDesigner.DesignControlContainer())
-        MdiController(New DevExpress.XtraReports.UserDesigner.XRDesignMdiController(Me._components))
+        Me.MainBar = New DevExpress.XtraBars.Bar()
+        Me.DesignBarManager = New DevExpress.XtraReports.UserDesigner.XRDesignBarManager(Me._components)
+        Me.DesignToolbar = New DevExpress.XtraReports.UserDesigner.DesignBar()
+        Me.FileMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.NewReportItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.OpenReportItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SaveReportItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SaveAllItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.PrintPreviewItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.PrintItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.UndoItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.RedoItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.EditMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.CutItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.CopyItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.PasteItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.DeleteItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SelectAllItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.FindItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ReplaceItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.InsertMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.TabButtonsList = New DevExpress.XtraReports.UserDesigner.BarReportTabButtonsListItem()
+        Me.ViewMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.ToolbarsList = New DevExpress.XtraReports.UserDesigner.XRBarToolbarsListItem()
+        Me.FormatMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.DockPanelsList = New DevExpress.XtraReports.UserDesigner.BarDockPanelsListItem()
+        Me.ToolsMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.ForeColorItem = New DevExpress.XtraReports.UserDesigner.CommandColorBarItem()
+        Me.BackColorItem = New DevExpress.XtraReports.UserDesigner.CommandColorBarItem()
+        Me.AlignMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.AlignLeftItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.AlignRightItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.AlignTopItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SizeMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.SameWidthItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SameHeightItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SameSizeItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.CenterItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ArrangeMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.BringToFrontItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.InsertControlItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.InsertTableItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.UngroupItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.LockItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.UnlockItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.InsertSubreportItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.WindowMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.AlignTextLeftItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ZoomOutItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ShowGridItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SnapToGridItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.HelpMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.ReportWizardItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.HelpItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ContentsItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SearchItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ReportMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.PreviewItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.RunItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ScriptsItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.PageSetupItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.DataMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.BindingItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.AboutItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ToolsSubMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.rulerItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.CustomizeItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.LayoutMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.ShowRulerCheck = New DevExpress.XtraReports.UserDesigner.CommandBarCheckItem()
+        Me.CascadeItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.ShowGuidesItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.SnapLinesItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.MdiChildrenList = New DevExpress.XtraBars.BarMdiChildrenListItem()
+        Me.PropertiesBar = New DevExpress.XtraReports.UserDesigner.DesignBar()
+        Me.ToolboxBar = New DevExpress.XtraReports.UserDesigner.DesignBar()
+        Me.FontNameEdit = New DevExpress.XtraBars.BarEditItem()
+        Me.RecentlyUsedFontsCombo = New DevExpress.XtraReports.UserDesigner.RecentlyUsedItemsComboBox()
+        Me.FontSizeEdit = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryFontSizeCombo = New DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox()
+        Me.alignmentBar = New DevExpress.XtraReports.UserDesigner.DesignBar()
+        Me.secondaryBar = New DevExpress.XtraReports.UserDesigner.DesignBar()
+        Me.statusItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.statusBar = New DevExpress.XtraBars.Bar()
+        Me.barCommandItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.zoomBarItem = New DevExpress.XtraReports.UserDesigner.XRZoomBarEditItem()
+        Me.secondRepositoryComboBox = New DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox()
+        Me.ZoomInItem = New DevExpress.XtraReports.UserDesigner.CommandBarItem()
+        Me.topDock = New DevExpress.XtraBars.BarDockControl()
+        Me.bottomDock = New DevExpress.XtraBars.BarDockControl()
+        Me.leftDock = New DevExpress.XtraBars.BarDockControl()
+        Me.rightDock = New DevExpress.XtraBars.BarDockControl()
+        Me.dockManager = New DevExpress.XtraReports.UserDesigner.XRDesignDockManager(Me._components)
+        Me.outlinePanel = New DevExpress.XtraBars.Docking.DockPanel()
+        Me.searchPanel = New DevExpress.XtraBars.Docking.DockPanel()
+        Me.reportExplorerPanel = New DevExpress.XtraReports.UserDesigner.ReportExplorerDockPanel()
+        Me.errorListContainer = New DevExpress.XtraReports.UserDesigner.DesignControlContainer()
+        Me.fieldListPanel = New DevExpress.XtraReports.UserDesigner.FieldListDockPanel()
+        Me.reportExplorerContainer = New DevExpress.XtraReports.UserDesigner.DesignControlContainer()
+        Me.fourthDockPanel = New DevExpress.XtraBars.Docking.DockPanel()
+        Me.propertyGridPanel = New DevExpress.XtraReports.UserDesigner.PropertyGridDockPanel()
+        Me.fifthDesignContainer = New DevExpress.XtraReports.UserDesigner.DesignControlContainer()
+        Me.reportGalleryPanel = New DevExpress.XtraReports.UserDesigner.ReportGalleryDockPanel()
+        Me.fieldListContainer = New DevExpress.XtraReports.UserDesigner.DesignControlContainer()
+        Me.firstDockPanel = New DevExpress.XtraBars.Docking.DockPanel()
+        Me.groupAndSortPanel = New DevExpress.XtraReports.UserDesigner.GroupAndSortDockPanel()
+        Me.designContainer = New DevExpress.XtraReports.UserDesigner.DesignControlContainer()
+        Me.errorListPanel = New DevExpress.XtraReports.UserDesigner.ErrorListDockPanel()
+        Me.reportGalleryContainer = New DevExpress.XtraReports.UserDesigner.DesignControlContainer()
+        Me.MdiController = New DevExpress.XtraReports.UserDesigner.XRDesignMdiController(Me._components)
         CType(DesignBarManager(), System.ComponentModel.ISupportInitialize).BeginInit()
         CType(RecentlyUsedFontsCombo(), System.ComponentModel.ISupportInitialize).BeginInit()
         CType(RepositoryFontSizeCombo(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetSecondRepositoryComboBox(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetDockManager(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetSecondDockPanel().SuspendLayout()
-        GetThirdDockPanel().SuspendLayout()
-        GetReportExplorerPanel().SuspendLayout()
-        GetFieldListPanel().SuspendLayout()
-        GetFourthDockPanel().SuspendLayout()
-        GetPropertyGridPanel().SuspendLayout()
-        GetReportGalleryPanel().SuspendLayout()
-        GetFirstDockPanel().SuspendLayout()
-        GetGroupAndSortPanel().SuspendLayout()
-        GetErrorListPanel().SuspendLayout()
+        CType(Me.secondRepositoryComboBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dockManager, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.outlinePanel.SuspendLayout()
+        Me.searchPanel.SuspendLayout()
+        Me.reportExplorerPanel.SuspendLayout()
+        Me.fieldListPanel.SuspendLayout()
+        Me.fourthDockPanel.SuspendLayout()
+        Me.propertyGridPanel.SuspendLayout()
+        Me.reportGalleryPanel.SuspendLayout()
+        Me.firstDockPanel.SuspendLayout()
+        Me.groupAndSortPanel.SuspendLayout()
+        Me.errorListPanel.SuspendLayout()
         CType(MdiController(), System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         MainBar().BarName = CallerVerifier.GetString2(-1142892336)
@@ -149,30 +149,30 @@ Partial Public NotInheritable Class ReportDesignerForm
         barInfo1.Bar = MainBar()
         barInfo1.ToolboxType = DevExpress.XtraReports.UserDesigner.ToolboxType.Standard
         DesignBarManager().BarInfos.AddRange(New DevExpress.XtraReports.UserDesigner.BarInfo() {barInfo1})
-        DesignBarManager().Bars.AddRange(New DevExpress.XtraBars.Bar() {DesignToolbar(), PropertiesBar(), ToolboxBar(), LayoutToolbar(), GetSecondaryBar(), GetStatusBar(), MainBar()})
-        DesignBarManager().DockControls.Add(GetTopDockControl())
-        DesignBarManager().DockControls.Add(GetBottomDockControl())
-        DesignBarManager().DockControls.Add(GetLeftDockControl())
-        DesignBarManager().DockControls.Add(GetRightDockControl())
-        DesignBarManager().DockManager = GetDockManager()
+        DesignBarManager().Bars.AddRange(New DevExpress.XtraBars.Bar() {DesignToolbar(), PropertiesBar(), ToolboxBar(), alignmentBar(), Me.secondaryBar, Me.statusBar, MainBar()})
+        DesignBarManager().DockControls.Add(Me.topDock)
+        DesignBarManager().DockControls.Add(Me.bottomDock)
+        DesignBarManager().DockControls.Add(Me.leftDock)
+        DesignBarManager().DockControls.Add(Me.rightDock)
+        DesignBarManager().DockManager = Me.dockManager
         DesignBarManager().FontNameBox = RecentlyUsedFontsCombo()
         DesignBarManager().FontNameEdit = FontNameEdit()
         DesignBarManager().FontSizeBox = RepositoryFontSizeCombo()
         DesignBarManager().FontSizeEdit = FontSizeEdit()
         DesignBarManager().Form = Me
         DesignBarManager().FormattingToolbar = ToolboxBar()
-        DesignBarManager().HintStaticItem = GetStatusItem()
+        DesignBarManager().HintStaticItem = Me.statusItem
         DesignBarManager().ImageStream = CType(resources.GetObject(CallerVerifier.GetString2(-1142892406)), DevExpress.Utils.ImageCollectionStreamer)
-        DesignBarManager().Items.AddRange(New DevExpress.XtraBars.BarItem() {FontNameEdit(), FontSizeEdit(), BoldItem(), AlignRightItem(), AlignTopItem(), ForeColorItem(), BackColorItem(), SameWidthItem(), SameHeightItem(), SameSizeItem(), CenterItem(), AlignToGridItem(), BringToFrontItem(), AlignCentersItem(), AlignRightsItem(), UngroupItem(), LockItem(), UnlockItem(), SizeToWidthItem(), ZoomOutItem(), ShowGridItem(), SnapToGridItem(), HorizontalEqualItem(), HelpItem(), ContentsItem(), SearchItem(), PreviewItem(), RunItem(), VerticalDecreaseItem(), PageSetupItem(), BindingItem(), CenterVerticallyItem(), OrderFrontItem(), CustomizeItem(), NewReportItem(), SaveReportItem(), SaveFileItem(), PasteItem(), DeleteItem(), SelectAllItem(), CutItem(), RedoActionItem(), GetStatusItem(), FileMenu(), EditMenu(), InsertMenu(), TabButtonsList(), ViewMenu(), ToolbarsList(), FormatMenu(), DockPanelsList(), ToolsMenu(), AlignMenu(), SizeMenu(), ArrangeMenu(), WindowMenu(), HelpMenu(), ReportMenu(), DataMenu(), ToolsSubMenu(), OpenReportItem(), PrintPreviewItem(), RedoItem(), FindItem(), ReplaceItem(), PrintItem(), LayoutMenu(), ShowRulerCheck(), CascadeItem(), ShowGuidesItem(), SnapLinesItem(), MdiChildrenList(), UndoItem(), GetBarCommandItem(), GetZoomBarItem(), ZoomInItem()})
-        DesignBarManager().LayoutToolbar = LayoutToolbar()
+        DesignBarManager().Items.AddRange(New DevExpress.XtraBars.BarItem() {FontNameEdit(), FontSizeEdit(), AlignLeftItem(), AlignRightItem(), AlignTopItem(), ForeColorItem(), BackColorItem(), SameWidthItem(), SameHeightItem(), SameSizeItem(), CenterItem(), InsertSubreportItem(), BringToFrontItem(), InsertControlItem(), InsertTableItem(), UngroupItem(), LockItem(), UnlockItem(), AlignTextLeftItem(), ZoomOutItem(), ShowGridItem(), SnapToGridItem(), ReportWizardItem(), HelpItem(), ContentsItem(), SearchItem(), PreviewItem(), RunItem(), ScriptsItem(), PageSetupItem(), BindingItem(), AboutItem(), rulerItem(), CustomizeItem(), NewReportItem(), SaveReportItem(), SaveAllItem(), PasteItem(), DeleteItem(), SelectAllItem(), CutItem(), CopyItem(), Me.statusItem, FileMenu(), EditMenu(), InsertMenu(), TabButtonsList(), ViewMenu(), ToolbarsList(), FormatMenu(), DockPanelsList(), ToolsMenu(), AlignMenu(), SizeMenu(), ArrangeMenu(), WindowMenu(), HelpMenu(), ReportMenu(), DataMenu(), ToolsSubMenu(), OpenReportItem(), PrintPreviewItem(), RedoItem(), FindItem(), ReplaceItem(), PrintItem(), LayoutMenu(), ShowRulerCheck(), CascadeItem(), ShowGuidesItem(), SnapLinesItem(), MdiChildrenList(), UndoItem(), Me.barCommandItem, Me.zoomBarItem, ZoomInItem()})
+        DesignBarManager().LayoutToolbar = alignmentBar()
         DesignBarManager().MainMenu = DesignToolbar()
         DesignBarManager().MaxItemId = 76
-        DesignBarManager().RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {RecentlyUsedFontsCombo(), RepositoryFontSizeCombo(), GetSecondRepositoryComboBox()})
-        DesignBarManager().StatusBar = GetSecondaryBar()
+        DesignBarManager().RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {RecentlyUsedFontsCombo(), RepositoryFontSizeCombo(), Me.secondRepositoryComboBox})
+        DesignBarManager().StatusBar = Me.secondaryBar
         DesignBarManager().Toolbar = PropertiesBar()
         DesignBarManager().TransparentEditorsMode = DevExpress.Utils.DefaultBoolean.[True]
         DesignBarManager().Updates.AddRange(New String() {CallerVerifier.GetString2(-1142892336)})
-        DesignBarManager().ZoomItem = GetZoomBarItem()
+        DesignBarManager().ZoomItem = Me.zoomBarItem
         DesignToolbar().BarName = CallerVerifier.GetString2(-1142892436)
         DesignToolbar().DockCol = 0
         DesignToolbar().DockRow = 0
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class ReportDesignerForm
         DesignToolbar().Text = CallerVerifier.GetString2(-1142892436)
         FileMenu().Caption = CallerVerifier.GetString2(-1142892420)
         FileMenu().Id = 43
-        FileMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(NewReportItem()), New DevExpress.XtraBars.LinkPersistInfo(OpenReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveFileItem(), True), New DevExpress.XtraBars.LinkPersistInfo(PrintPreviewItem()), New DevExpress.XtraBars.LinkPersistInfo(PrintItem()), New DevExpress.XtraBars.LinkPersistInfo(UndoItem()), New DevExpress.XtraBars.LinkPersistInfo(RedoItem(), True)})
+        FileMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(NewReportItem()), New DevExpress.XtraBars.LinkPersistInfo(OpenReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveAllItem(), True), New DevExpress.XtraBars.LinkPersistInfo(PrintPreviewItem()), New DevExpress.XtraBars.LinkPersistInfo(PrintItem()), New DevExpress.XtraBars.LinkPersistInfo(UndoItem()), New DevExpress.XtraBars.LinkPersistInfo(RedoItem(), True)})
         FileMenu().Name = CallerVerifier.GetString2(-1142892472)
         NewReportItem().Caption = CallerVerifier.GetString2(-1142892454)
         NewReportItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.NewReport
@@ -206,13 +206,13 @@ Partial Public NotInheritable Class ReportDesignerForm
         SaveReportItem().Id = 35
         SaveReportItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.O Or System.Windows.Forms.Keys.Control)
         SaveReportItem().Name = CallerVerifier.GetString2(-1142892120)
-        SaveFileItem().Caption = CallerVerifier.GetString2(-1142892098)
-        SaveFileItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SaveFile
-        SaveFileItem().Enabled = False
-        SaveFileItem().Hint = CallerVerifier.GetString2(-1142892150)
-        SaveFileItem().Id = 36
-        SaveFileItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.S Or System.Windows.Forms.Keys.Control)
-        SaveFileItem().Name = CallerVerifier.GetString2(-1142892132)
+        SaveAllItem().Caption = CallerVerifier.GetString2(-1142892098)
+        SaveAllItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SaveFile
+        SaveAllItem().Enabled = False
+        SaveAllItem().Hint = CallerVerifier.GetString2(-1142892150)
+        SaveAllItem().Id = 36
+        SaveAllItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.S Or System.Windows.Forms.Keys.Control)
+        SaveAllItem().Name = CallerVerifier.GetString2(-1142892132)
         PrintPreviewItem().Caption = CallerVerifier.GetString2(-1142892190)
         PrintPreviewItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SaveFileAs
         PrintPreviewItem().Enabled = False
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class ReportDesignerForm
         RedoItem().Name = CallerVerifier.GetString2(-1142638246)
         EditMenu().Caption = CallerVerifier.GetString2(-1142891814)
         EditMenu().Id = 44
-        EditMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(CutItem(), True), New DevExpress.XtraBars.LinkPersistInfo(RedoActionItem()), New DevExpress.XtraBars.LinkPersistInfo(PasteItem(), True), New DevExpress.XtraBars.LinkPersistInfo(DeleteItem()), New DevExpress.XtraBars.LinkPersistInfo(SelectAllItem()), New DevExpress.XtraBars.LinkPersistInfo(FindItem()), New DevExpress.XtraBars.LinkPersistInfo(ReplaceItem(), True)})
+        EditMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(CutItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CopyItem()), New DevExpress.XtraBars.LinkPersistInfo(PasteItem(), True), New DevExpress.XtraBars.LinkPersistInfo(DeleteItem()), New DevExpress.XtraBars.LinkPersistInfo(SelectAllItem()), New DevExpress.XtraBars.LinkPersistInfo(FindItem()), New DevExpress.XtraBars.LinkPersistInfo(ReplaceItem(), True)})
         EditMenu().Name = CallerVerifier.GetString2(-1142891818)
         CutItem().Caption = CallerVerifier.GetString2(-1142891872)
         CutItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.Undo
@@ -250,13 +250,13 @@ Partial Public NotInheritable Class ReportDesignerForm
         CutItem().Id = 40
         CutItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Z Or System.Windows.Forms.Keys.Control)
         CutItem().Name = CallerVerifier.GetString2(-1142891874)
-        RedoActionItem().Caption = CallerVerifier.GetString2(-1142891928)
-        RedoActionItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.Redo
-        RedoActionItem().Enabled = False
-        RedoActionItem().Hint = CallerVerifier.GetString2(-1142891932)
-        RedoActionItem().Id = 41
-        RedoActionItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Y Or System.Windows.Forms.Keys.Control)
-        RedoActionItem().Name = CallerVerifier.GetString2(-1142891962)
+        CopyItem().Caption = CallerVerifier.GetString2(-1142891928)
+        CopyItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.Redo
+        CopyItem().Enabled = False
+        CopyItem().Hint = CallerVerifier.GetString2(-1142891932)
+        CopyItem().Id = 41
+        CopyItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Y Or System.Windows.Forms.Keys.Control)
+        CopyItem().Name = CallerVerifier.GetString2(-1142891962)
         PasteItem().Caption = CallerVerifier.GetString2(-1142891952)
         PasteItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.Cut
         PasteItem().Enabled = False
@@ -338,15 +338,15 @@ Partial Public NotInheritable Class ReportDesignerForm
         BackColorItem().Name = CallerVerifier.GetString2(-1142891127)
         AlignMenu().Caption = CallerVerifier.GetString2(-1142891106)
         AlignMenu().Id = 52
-        AlignMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(BoldItem(), True), New DevExpress.XtraBars.LinkPersistInfo(AlignRightItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignTopItem())})
+        AlignMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(AlignLeftItem(), True), New DevExpress.XtraBars.LinkPersistInfo(AlignRightItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignTopItem())})
         AlignMenu().Name = CallerVerifier.GetString2(-1142891158)
-        BoldItem().Caption = CallerVerifier.GetString2(-1142891164)
-        BoldItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.FontBold
-        BoldItem().Enabled = False
-        BoldItem().Hint = CallerVerifier.GetString2(-1142891152)
-        BoldItem().Id = 2
-        BoldItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.B Or System.Windows.Forms.Keys.Control)
-        BoldItem().Name = CallerVerifier.GetString2(-1142891169)
+        AlignLeftItem().Caption = CallerVerifier.GetString2(-1142891164)
+        AlignLeftItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.FontBold
+        AlignLeftItem().Enabled = False
+        AlignLeftItem().Hint = CallerVerifier.GetString2(-1142891152)
+        AlignLeftItem().Id = 2
+        AlignLeftItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.B Or System.Windows.Forms.Keys.Control)
+        AlignLeftItem().Name = CallerVerifier.GetString2(-1142891169)
         AlignRightItem().Caption = CallerVerifier.GetString2(-1142891219)
         AlignRightItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.FontItalic
         AlignRightItem().Enabled = False
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class ReportDesignerForm
         CenterItem().Name = CallerVerifier.GetString2(-1142890600)
         ArrangeMenu().Caption = CallerVerifier.GetString2(-1142890656)
         ArrangeMenu().Id = 54
-        ArrangeMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(BringToFrontItem(), True), New DevExpress.XtraBars.LinkPersistInfo(AlignCentersItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignRightsItem()), New DevExpress.XtraBars.LinkPersistInfo(UngroupItem(), True), New DevExpress.XtraBars.LinkPersistInfo(LockItem()), New DevExpress.XtraBars.LinkPersistInfo(UnlockItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignToGridItem(), True)})
+        ArrangeMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(BringToFrontItem(), True), New DevExpress.XtraBars.LinkPersistInfo(InsertControlItem()), New DevExpress.XtraBars.LinkPersistInfo(InsertTableItem()), New DevExpress.XtraBars.LinkPersistInfo(UngroupItem(), True), New DevExpress.XtraBars.LinkPersistInfo(LockItem()), New DevExpress.XtraBars.LinkPersistInfo(UnlockItem()), New DevExpress.XtraBars.LinkPersistInfo(InsertSubreportItem(), True)})
         ArrangeMenu().Name = CallerVerifier.GetString2(-1142890637)
         BringToFrontItem().Caption = CallerVerifier.GetString2(-1142890676)
         BringToFrontItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignLeft
@@ -399,18 +399,18 @@ Partial Public NotInheritable Class ReportDesignerForm
         BringToFrontItem().Hint = CallerVerifier.GetString2(-1142890657)
         BringToFrontItem().Id = 12
         BringToFrontItem().Name = CallerVerifier.GetString2(-1142890704)
-        AlignCentersItem().Caption = CallerVerifier.GetString2(-1142890747)
-        AlignCentersItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignVerticalCenters
-        AlignCentersItem().Enabled = False
-        AlignCentersItem().Hint = CallerVerifier.GetString2(-1142890730)
-        AlignCentersItem().Id = 13
-        AlignCentersItem().Name = CallerVerifier.GetString2(-1142906670)
-        AlignRightsItem().Caption = CallerVerifier.GetString2(-1142890519)
-        AlignRightsItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignRight
-        AlignRightsItem().Enabled = False
-        AlignRightsItem().Hint = CallerVerifier.GetString2(-1142906692)
-        AlignRightsItem().Id = 14
-        AlignRightsItem().Name = CallerVerifier.GetString2(-1142906732)
+        InsertControlItem().Caption = CallerVerifier.GetString2(-1142890747)
+        InsertControlItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignVerticalCenters
+        InsertControlItem().Enabled = False
+        InsertControlItem().Hint = CallerVerifier.GetString2(-1142890730)
+        InsertControlItem().Id = 13
+        InsertControlItem().Name = CallerVerifier.GetString2(-1142906670)
+        InsertTableItem().Caption = CallerVerifier.GetString2(-1142890519)
+        InsertTableItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignRight
+        InsertTableItem().Enabled = False
+        InsertTableItem().Hint = CallerVerifier.GetString2(-1142906692)
+        InsertTableItem().Id = 14
+        InsertTableItem().Name = CallerVerifier.GetString2(-1142906732)
         UngroupItem().Caption = CallerVerifier.GetString2(-1142906760)
         UngroupItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignTop
         UngroupItem().Enabled = False
@@ -429,22 +429,22 @@ Partial Public NotInheritable Class ReportDesignerForm
         UnlockItem().Hint = CallerVerifier.GetString2(-1142906448)
         UnlockItem().Id = 17
         UnlockItem().Name = CallerVerifier.GetString2(-1142906521)
-        AlignToGridItem().Caption = CallerVerifier.GetString2(-1142906550)
-        AlignToGridItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignToGrid
-        AlignToGridItem().Enabled = False
-        AlignToGridItem().Hint = CallerVerifier.GetString2(-1142906533)
-        AlignToGridItem().Id = 11
-        AlignToGridItem().Name = CallerVerifier.GetString2(-1142906620)
+        InsertSubreportItem().Caption = CallerVerifier.GetString2(-1142906550)
+        InsertSubreportItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.AlignToGrid
+        InsertSubreportItem().Enabled = False
+        InsertSubreportItem().Hint = CallerVerifier.GetString2(-1142906533)
+        InsertSubreportItem().Id = 11
+        InsertSubreportItem().Name = CallerVerifier.GetString2(-1142906620)
         WindowMenu().Caption = CallerVerifier.GetString2(-1142906129)
         WindowMenu().Id = 55
-        WindowMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(SizeToWidthItem(), True), New DevExpress.XtraBars.LinkPersistInfo(ZoomOutItem()), New DevExpress.XtraBars.LinkPersistInfo(ShowGridItem()), New DevExpress.XtraBars.LinkPersistInfo(SnapToGridItem())})
+        WindowMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(AlignTextLeftItem(), True), New DevExpress.XtraBars.LinkPersistInfo(ZoomOutItem()), New DevExpress.XtraBars.LinkPersistInfo(ShowGridItem()), New DevExpress.XtraBars.LinkPersistInfo(SnapToGridItem())})
         WindowMenu().Name = CallerVerifier.GetString2(-1142906127)
-        SizeToWidthItem().Caption = CallerVerifier.GetString2(-1142906169)
-        SizeToWidthItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SizeToControlWidth
-        SizeToWidthItem().Enabled = False
-        SizeToWidthItem().Hint = CallerVerifier.GetString2(-1142906158)
-        SizeToWidthItem().Id = 18
-        SizeToWidthItem().Name = CallerVerifier.GetString2(-1142906235)
+        AlignTextLeftItem().Caption = CallerVerifier.GetString2(-1142906169)
+        AlignTextLeftItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SizeToControlWidth
+        AlignTextLeftItem().Enabled = False
+        AlignTextLeftItem().Hint = CallerVerifier.GetString2(-1142906158)
+        AlignTextLeftItem().Id = 18
+        AlignTextLeftItem().Name = CallerVerifier.GetString2(-1142906235)
         ZoomOutItem().Caption = CallerVerifier.GetString2(-1142906271)
         ZoomOutItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SizeToGrid
         ZoomOutItem().Enabled = False
@@ -465,14 +465,14 @@ Partial Public NotInheritable Class ReportDesignerForm
         SnapToGridItem().Name = CallerVerifier.GetString2(-1142905968)
         HelpMenu().Caption = CallerVerifier.GetString2(-1142905991)
         HelpMenu().Id = 56
-        HelpMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(HorizontalEqualItem(), True), New DevExpress.XtraBars.LinkPersistInfo(HelpItem()), New DevExpress.XtraBars.LinkPersistInfo(ContentsItem()), New DevExpress.XtraBars.LinkPersistInfo(SearchItem())})
+        HelpMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(ReportWizardItem(), True), New DevExpress.XtraBars.LinkPersistInfo(HelpItem()), New DevExpress.XtraBars.LinkPersistInfo(ContentsItem()), New DevExpress.XtraBars.LinkPersistInfo(SearchItem())})
         HelpMenu().Name = CallerVerifier.GetString2(-1142906041)
-        HorizontalEqualItem().Caption = CallerVerifier.GetString2(-1142906068)
-        HorizontalEqualItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.HorizSpaceMakeEqual
-        HorizontalEqualItem().Enabled = False
-        HorizontalEqualItem().Hint = CallerVerifier.GetString2(-1142906062)
-        HorizontalEqualItem().Id = 22
-        HorizontalEqualItem().Name = CallerVerifier.GetString2(-1142905601)
+        ReportWizardItem().Caption = CallerVerifier.GetString2(-1142906068)
+        ReportWizardItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.HorizSpaceMakeEqual
+        ReportWizardItem().Enabled = False
+        ReportWizardItem().Hint = CallerVerifier.GetString2(-1142906062)
+        ReportWizardItem().Id = 22
+        ReportWizardItem().Name = CallerVerifier.GetString2(-1142905601)
         HelpItem().Caption = CallerVerifier.GetString2(-1142905638)
         HelpItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.HorizSpaceIncrease
         HelpItem().Enabled = False
@@ -493,7 +493,7 @@ Partial Public NotInheritable Class ReportDesignerForm
         SearchItem().Name = CallerVerifier.GetString2(-1142905429)
         ReportMenu().Caption = CallerVerifier.GetString2(-1142905420)
         ReportMenu().Id = 57
-        ReportMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(PreviewItem(), True), New DevExpress.XtraBars.LinkPersistInfo(RunItem()), New DevExpress.XtraBars.LinkPersistInfo(VerticalDecreaseItem()), New DevExpress.XtraBars.LinkPersistInfo(PageSetupItem())})
+        ReportMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(PreviewItem(), True), New DevExpress.XtraBars.LinkPersistInfo(RunItem()), New DevExpress.XtraBars.LinkPersistInfo(ScriptsItem()), New DevExpress.XtraBars.LinkPersistInfo(PageSetupItem())})
         ReportMenu().Name = CallerVerifier.GetString2(-1142905444)
         PreviewItem().Caption = CallerVerifier.GetString2(-1142906068)
         PreviewItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.VertSpaceMakeEqual
@@ -507,12 +507,12 @@ Partial Public NotInheritable Class ReportDesignerForm
         RunItem().Hint = CallerVerifier.GetString2(-1142905686)
         RunItem().Id = 27
         RunItem().Name = CallerVerifier.GetString2(-1142905529)
-        VerticalDecreaseItem().Caption = CallerVerifier.GetString2(-1142905731)
-        VerticalDecreaseItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.VertSpaceDecrease
-        VerticalDecreaseItem().Enabled = False
-        VerticalDecreaseItem().Hint = CallerVerifier.GetString2(-1142905779)
-        VerticalDecreaseItem().Id = 28
-        VerticalDecreaseItem().Name = CallerVerifier.GetString2(-1142905556)
+        ScriptsItem().Caption = CallerVerifier.GetString2(-1142905731)
+        ScriptsItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.VertSpaceDecrease
+        ScriptsItem().Enabled = False
+        ScriptsItem().Hint = CallerVerifier.GetString2(-1142905779)
+        ScriptsItem().Id = 28
+        ScriptsItem().Name = CallerVerifier.GetString2(-1142905556)
         PageSetupItem().Caption = CallerVerifier.GetString2(-1142905840)
         PageSetupItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.VertSpaceConcatenate
         PageSetupItem().Enabled = False
@@ -521,7 +521,7 @@ Partial Public NotInheritable Class ReportDesignerForm
         PageSetupItem().Name = CallerVerifier.GetString2(-1142905591)
         DataMenu().Caption = CallerVerifier.GetString2(-1142905109)
         DataMenu().Id = 58
-        DataMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(BindingItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CenterVerticallyItem())})
+        DataMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(BindingItem(), True), New DevExpress.XtraBars.LinkPersistInfo(AboutItem())})
         DataMenu().Name = CallerVerifier.GetString2(-1142905091)
         BindingItem().Caption = CallerVerifier.GetString2(-1142905139)
         BindingItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.CenterHorizontally
@@ -529,22 +529,22 @@ Partial Public NotInheritable Class ReportDesignerForm
         BindingItem().Hint = CallerVerifier.GetString2(-1142905135)
         BindingItem().Id = 30
         BindingItem().Name = CallerVerifier.GetString2(-1142905197)
-        CenterVerticallyItem().Caption = CallerVerifier.GetString2(-1142905217)
-        CenterVerticallyItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.CenterVertically
-        CenterVerticallyItem().Enabled = False
-        CenterVerticallyItem().Hint = CallerVerifier.GetString2(-1142905267)
-        CenterVerticallyItem().Id = 31
-        CenterVerticallyItem().Name = CallerVerifier.GetString2(-1142905335)
+        AboutItem().Caption = CallerVerifier.GetString2(-1142905217)
+        AboutItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.CenterVertically
+        AboutItem().Enabled = False
+        AboutItem().Hint = CallerVerifier.GetString2(-1142905267)
+        AboutItem().Id = 31
+        AboutItem().Name = CallerVerifier.GetString2(-1142905335)
         ToolsSubMenu().Caption = CallerVerifier.GetString2(-1142905321)
         ToolsSubMenu().Id = 59
-        ToolsSubMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(OrderFrontItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CustomizeItem())})
+        ToolsSubMenu().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(rulerItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CustomizeItem())})
         ToolsSubMenu().Name = CallerVerifier.GetString2(-1142904862)
-        OrderFrontItem().Caption = CallerVerifier.GetString2(-1142904845)
-        OrderFrontItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.BringToFront
-        OrderFrontItem().Enabled = False
-        OrderFrontItem().Hint = CallerVerifier.GetString2(-1142904891)
-        OrderFrontItem().Id = 32
-        OrderFrontItem().Name = CallerVerifier.GetString2(-1142904906)
+        rulerItem().Caption = CallerVerifier.GetString2(-1142904845)
+        rulerItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.BringToFront
+        rulerItem().Enabled = False
+        rulerItem().Hint = CallerVerifier.GetString2(-1142904891)
+        rulerItem().Id = 32
+        rulerItem().Name = CallerVerifier.GetString2(-1142904906)
         CustomizeItem().Caption = CallerVerifier.GetString2(-1142904936)
         CustomizeItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.SendToBack
         CustomizeItem().Enabled = False
@@ -589,13 +589,13 @@ Partial Public NotInheritable Class ReportDesignerForm
         PropertiesBar().DockCol = 0
         PropertiesBar().DockRow = 1
         PropertiesBar().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        PropertiesBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(NewReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveFileItem()), New DevExpress.XtraBars.LinkPersistInfo(PrintItem()), New DevExpress.XtraBars.LinkPersistInfo(PasteItem(), True), New DevExpress.XtraBars.LinkPersistInfo(DeleteItem()), New DevExpress.XtraBars.LinkPersistInfo(SelectAllItem()), New DevExpress.XtraBars.LinkPersistInfo(CutItem(), True), New DevExpress.XtraBars.LinkPersistInfo(RedoActionItem())})
+        PropertiesBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(NewReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveReportItem()), New DevExpress.XtraBars.LinkPersistInfo(SaveAllItem()), New DevExpress.XtraBars.LinkPersistInfo(PrintItem()), New DevExpress.XtraBars.LinkPersistInfo(PasteItem(), True), New DevExpress.XtraBars.LinkPersistInfo(DeleteItem()), New DevExpress.XtraBars.LinkPersistInfo(SelectAllItem()), New DevExpress.XtraBars.LinkPersistInfo(CutItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CopyItem())})
         PropertiesBar().Text = CallerVerifier.GetString2(-1144292212)
         ToolboxBar().BarName = CallerVerifier.GetString2(-1142904393)
         ToolboxBar().DockCol = 1
         ToolboxBar().DockRow = 1
         ToolboxBar().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        ToolboxBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(FontNameEdit()), New DevExpress.XtraBars.LinkPersistInfo(FontSizeEdit()), New DevExpress.XtraBars.LinkPersistInfo(BoldItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignRightItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignTopItem()), New DevExpress.XtraBars.LinkPersistInfo(ForeColorItem(), True), New DevExpress.XtraBars.LinkPersistInfo(BackColorItem()), New DevExpress.XtraBars.LinkPersistInfo(SameWidthItem(), True), New DevExpress.XtraBars.LinkPersistInfo(SameHeightItem()), New DevExpress.XtraBars.LinkPersistInfo(SameSizeItem()), New DevExpress.XtraBars.LinkPersistInfo(CenterItem())})
+        ToolboxBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(FontNameEdit()), New DevExpress.XtraBars.LinkPersistInfo(FontSizeEdit()), New DevExpress.XtraBars.LinkPersistInfo(AlignLeftItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignRightItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignTopItem()), New DevExpress.XtraBars.LinkPersistInfo(ForeColorItem(), True), New DevExpress.XtraBars.LinkPersistInfo(BackColorItem()), New DevExpress.XtraBars.LinkPersistInfo(SameWidthItem(), True), New DevExpress.XtraBars.LinkPersistInfo(SameHeightItem()), New DevExpress.XtraBars.LinkPersistInfo(SameSizeItem()), New DevExpress.XtraBars.LinkPersistInfo(CenterItem())})
         ToolboxBar().Text = CallerVerifier.GetString2(-1142904393)
         FontNameEdit().Caption = CallerVerifier.GetString2(-1142904418)
         FontNameEdit().Edit = RecentlyUsedFontsCombo()
@@ -617,49 +617,49 @@ Partial Public NotInheritable Class ReportDesignerForm
         RepositoryFontSizeCombo().AutoHeight = False
         RepositoryFontSizeCombo().Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         RepositoryFontSizeCombo().Name = CallerVerifier.GetString2(-1142904527)
-        LayoutToolbar().BarName = CallerVerifier.GetString2(-1142904555)
-        LayoutToolbar().DockCol = 0
-        LayoutToolbar().DockRow = 2
-        LayoutToolbar().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        LayoutToolbar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(AlignToGridItem()), New DevExpress.XtraBars.LinkPersistInfo(BringToFrontItem(), True), New DevExpress.XtraBars.LinkPersistInfo(AlignCentersItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignRightsItem()), New DevExpress.XtraBars.LinkPersistInfo(UngroupItem(), True), New DevExpress.XtraBars.LinkPersistInfo(LockItem()), New DevExpress.XtraBars.LinkPersistInfo(UnlockItem()), New DevExpress.XtraBars.LinkPersistInfo(SizeToWidthItem(), True), New DevExpress.XtraBars.LinkPersistInfo(ZoomOutItem()), New DevExpress.XtraBars.LinkPersistInfo(ShowGridItem()), New DevExpress.XtraBars.LinkPersistInfo(SnapToGridItem()), New DevExpress.XtraBars.LinkPersistInfo(HorizontalEqualItem(), True), New DevExpress.XtraBars.LinkPersistInfo(HelpItem()), New DevExpress.XtraBars.LinkPersistInfo(ContentsItem()), New DevExpress.XtraBars.LinkPersistInfo(SearchItem()), New DevExpress.XtraBars.LinkPersistInfo(PreviewItem(), True), New DevExpress.XtraBars.LinkPersistInfo(RunItem()), New DevExpress.XtraBars.LinkPersistInfo(VerticalDecreaseItem()), New DevExpress.XtraBars.LinkPersistInfo(PageSetupItem()), New DevExpress.XtraBars.LinkPersistInfo(BindingItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CenterVerticallyItem()), New DevExpress.XtraBars.LinkPersistInfo(OrderFrontItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CustomizeItem())})
-        LayoutToolbar().Text = CallerVerifier.GetString2(-1142904555)
-        GetSecondaryBar().BarName = CallerVerifier.GetString2(-1142904072)
-        GetSecondaryBar().CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
-        GetSecondaryBar().DockCol = 0
-        GetSecondaryBar().DockRow = 0
-        GetSecondaryBar().DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        GetSecondaryBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(GetStatusItem())})
-        GetSecondaryBar().OptionsBar.AllowQuickCustomization = False
-        GetSecondaryBar().OptionsBar.DrawDragBorder = False
-        GetSecondaryBar().OptionsBar.UseWholeRow = True
-        GetSecondaryBar().Text = CallerVerifier.GetString2(-1142904072)
-        GetStatusItem().AutoSize = DevExpress.XtraBars.BarStaticItemSize.Spring
-        GetStatusItem().Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        GetStatusItem().Id = 42
-        GetStatusItem().Name = CallerVerifier.GetString2(-1142904113)
-        GetStatusBar().BarName = CallerVerifier.GetString2(-1142904103)
-        GetStatusBar().DockCol = 1
-        GetStatusBar().DockRow = 2
-        GetStatusBar().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        GetStatusBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(GetBarCommandItem()), New DevExpress.XtraBars.LinkPersistInfo(GetZoomBarItem()), New DevExpress.XtraBars.LinkPersistInfo(ZoomInItem())})
-        GetStatusBar().Text = CallerVerifier.GetString2(-1142904103)
-        GetBarCommandItem().Caption = CallerVerifier.GetString2(-1142904146)
-        GetBarCommandItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.ZoomOut
-        GetBarCommandItem().Enabled = False
-        GetBarCommandItem().Hint = CallerVerifier.GetString2(-1142904129)
-        GetBarCommandItem().Id = 73
-        GetBarCommandItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Subtract Or System.Windows.Forms.Keys.Control)
-        GetBarCommandItem().Name = CallerVerifier.GetString2(-1142904163)
-        GetZoomBarItem().Caption = CallerVerifier.GetString2(-1142904212)
-        GetZoomBarItem().Edit = GetSecondRepositoryComboBox()
-        GetZoomBarItem().EditWidth = 70
-        GetZoomBarItem().Enabled = False
-        GetZoomBarItem().Hint = CallerVerifier.GetString2(-1142904199)
-        GetZoomBarItem().Id = 74
-        GetZoomBarItem().Name = CallerVerifier.GetString2(-1142904237)
-        GetSecondRepositoryComboBox().AutoComplete = False
-        GetSecondRepositoryComboBox().Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        GetSecondRepositoryComboBox().Name = CallerVerifier.GetString2(-1142904275)
+        alignmentBar().BarName = CallerVerifier.GetString2(-1142904555)
+        alignmentBar().DockCol = 0
+        alignmentBar().DockRow = 2
+        alignmentBar().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        alignmentBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(InsertSubreportItem()), New DevExpress.XtraBars.LinkPersistInfo(BringToFrontItem(), True), New DevExpress.XtraBars.LinkPersistInfo(InsertControlItem()), New DevExpress.XtraBars.LinkPersistInfo(InsertTableItem()), New DevExpress.XtraBars.LinkPersistInfo(UngroupItem(), True), New DevExpress.XtraBars.LinkPersistInfo(LockItem()), New DevExpress.XtraBars.LinkPersistInfo(UnlockItem()), New DevExpress.XtraBars.LinkPersistInfo(AlignTextLeftItem(), True), New DevExpress.XtraBars.LinkPersistInfo(ZoomOutItem()), New DevExpress.XtraBars.LinkPersistInfo(ShowGridItem()), New DevExpress.XtraBars.LinkPersistInfo(SnapToGridItem()), New DevExpress.XtraBars.LinkPersistInfo(ReportWizardItem(), True), New DevExpress.XtraBars.LinkPersistInfo(HelpItem()), New DevExpress.XtraBars.LinkPersistInfo(ContentsItem()), New DevExpress.XtraBars.LinkPersistInfo(SearchItem()), New DevExpress.XtraBars.LinkPersistInfo(PreviewItem(), True), New DevExpress.XtraBars.LinkPersistInfo(RunItem()), New DevExpress.XtraBars.LinkPersistInfo(ScriptsItem()), New DevExpress.XtraBars.LinkPersistInfo(PageSetupItem()), New DevExpress.XtraBars.LinkPersistInfo(BindingItem(), True), New DevExpress.XtraBars.LinkPersistInfo(AboutItem()), New DevExpress.XtraBars.LinkPersistInfo(rulerItem(), True), New DevExpress.XtraBars.LinkPersistInfo(CustomizeItem())})
+        alignmentBar().Text = CallerVerifier.GetString2(-1142904555)
+        Me.secondaryBar.BarName = CallerVerifier.GetString2(-1142904072)
+        Me.secondaryBar.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.secondaryBar.DockCol = 0
+        Me.secondaryBar.DockRow = 0
+        Me.secondaryBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.secondaryBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.statusItem)})
+        Me.secondaryBar.OptionsBar.AllowQuickCustomization = False
+        Me.secondaryBar.OptionsBar.DrawDragBorder = False
+        Me.secondaryBar.OptionsBar.UseWholeRow = True
+        Me.secondaryBar.Text = CallerVerifier.GetString2(-1142904072)
+        Me.statusItem.AutoSize = DevExpress.XtraBars.BarStaticItemSize.Spring
+        Me.statusItem.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.statusItem.Id = 42
+        Me.statusItem.Name = CallerVerifier.GetString2(-1142904113)
+        Me.statusBar.BarName = CallerVerifier.GetString2(-1142904103)
+        Me.statusBar.DockCol = 1
+        Me.statusBar.DockRow = 2
+        Me.statusBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.statusBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.barCommandItem), New DevExpress.XtraBars.LinkPersistInfo(Me.zoomBarItem), New DevExpress.XtraBars.LinkPersistInfo(ZoomInItem())})
+        Me.statusBar.Text = CallerVerifier.GetString2(-1142904103)
+        Me.barCommandItem.Caption = CallerVerifier.GetString2(-1142904146)
+        Me.barCommandItem.Command = DevExpress.XtraReports.UserDesigner.ReportCommand.ZoomOut
+        Me.barCommandItem.Enabled = False
+        Me.barCommandItem.Hint = CallerVerifier.GetString2(-1142904129)
+        Me.barCommandItem.Id = 73
+        Me.barCommandItem.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Subtract Or System.Windows.Forms.Keys.Control)
+        Me.barCommandItem.Name = CallerVerifier.GetString2(-1142904163)
+        Me.zoomBarItem.Caption = CallerVerifier.GetString2(-1142904212)
+        Me.zoomBarItem.Edit = Me.secondRepositoryComboBox
+        Me.zoomBarItem.EditWidth = 70
+        Me.zoomBarItem.Enabled = False
+        Me.zoomBarItem.Hint = CallerVerifier.GetString2(-1142904199)
+        Me.zoomBarItem.Id = 74
+        Me.zoomBarItem.Name = CallerVerifier.GetString2(-1142904237)
+        Me.secondRepositoryComboBox.AutoComplete = False
+        Me.secondRepositoryComboBox.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.secondRepositoryComboBox.Name = CallerVerifier.GetString2(-1142904275)
         ZoomInItem().Caption = CallerVerifier.GetString2(-1142904319)
         ZoomInItem().Command = DevExpress.XtraReports.UserDesigner.ReportCommand.ZoomIn
         ZoomInItem().Enabled = False
@@ -667,182 +667,182 @@ Partial Public NotInheritable Class ReportDesignerForm
         ZoomInItem().Id = 75
         ZoomInItem().ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Add Or System.Windows.Forms.Keys.Control)
         ZoomInItem().Name = CallerVerifier.GetString2(-1142903822)
-        GetTopDockControl().CausesValidation = False
-        GetTopDockControl().Dock = System.Windows.Forms.DockStyle.Top
-        GetTopDockControl().Location = New System.Drawing.Point(0, 0)
-        GetTopDockControl().Manager = DesignBarManager()
-        GetTopDockControl().Size = New System.Drawing.Size(1230, 71)
-        GetBottomDockControl().CausesValidation = False
-        GetBottomDockControl().Dock = System.Windows.Forms.DockStyle.Bottom
-        GetBottomDockControl().Location = New System.Drawing.Point(0, 688)
-        GetBottomDockControl().Manager = DesignBarManager()
-        GetBottomDockControl().Size = New System.Drawing.Size(1230, 22)
-        GetLeftDockControl().CausesValidation = False
-        GetLeftDockControl().Dock = System.Windows.Forms.DockStyle.Left
-        GetLeftDockControl().Location = New System.Drawing.Point(0, 71)
-        GetLeftDockControl().Manager = DesignBarManager()
-        GetLeftDockControl().Size = New System.Drawing.Size(21, 617)
-        GetRightDockControl().CausesValidation = False
-        GetRightDockControl().Dock = System.Windows.Forms.DockStyle.Right
-        GetRightDockControl().Location = New System.Drawing.Point(1230, 71)
-        GetRightDockControl().Manager = DesignBarManager()
-        GetRightDockControl().Size = New System.Drawing.Size(0, 617)
-        GetDockManager().Form = Me
-        GetDockManager().ImageStream = CType(resources.GetObject(CallerVerifier.GetString2(-1142903870)), DevExpress.Utils.ImageCollectionStreamer)
-        GetDockManager().MenuManager = DesignBarManager()
-        GetDockManager().RootPanels.AddRange(New DevExpress.XtraBars.Docking.DockPanel() {GetSecondDockPanel(), GetFirstDockPanel()})
-        GetDockManager().TopZIndexControls.AddRange(New String() {CallerVerifier.GetString2(-1142647193), CallerVerifier.GetString2(-1142647202), CallerVerifier.GetString2(-1142647293), CallerVerifier.GetString2(-1142646810), CallerVerifier.GetString2(-1142646817), CallerVerifier.GetString2(-1142646862), CallerVerifier.GetString2(-1142646943), CallerVerifier.GetString2(-1142646958), CallerVerifier.GetString2(-1142647015), CallerVerifier.GetString2(-1142646584), CallerVerifier.GetString2(-1142646617), CallerVerifier.GetString2(-1142646662)})
-        GetSecondDockPanel().Controls.Add(GetThirdDockPanel())
-        GetSecondDockPanel().Controls.Add(GetFourthDockPanel())
-        GetSecondDockPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Right
-        GetSecondDockPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903877))
-        GetSecondDockPanel().Location = New System.Drawing.Point(855, 71)
-        GetSecondDockPanel().Name = CallerVerifier.GetString2(-1142646754)
-        GetSecondDockPanel().OriginalSize = New System.Drawing.Size(375, 200)
-        GetSecondDockPanel().Size = New System.Drawing.Size(375, 617)
-        GetSecondDockPanel().Text = CallerVerifier.GetString2(-1142646754)
-        GetThirdDockPanel().ActiveChild = GetReportExplorerPanel()
-        GetThirdDockPanel().Controls.Add(GetReportExplorerPanel())
-        GetThirdDockPanel().Controls.Add(GetFieldListPanel())
-        GetThirdDockPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetThirdDockPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903920))
-        GetThirdDockPanel().Location = New System.Drawing.Point(0, 0)
-        GetThirdDockPanel().Name = CallerVerifier.GetString2(-1142903987)
-        GetThirdDockPanel().OriginalSize = New System.Drawing.Size(375, 125)
-        GetThirdDockPanel().Size = New System.Drawing.Size(375, 310)
-        GetThirdDockPanel().Tabbed = True
-        GetThirdDockPanel().Text = CallerVerifier.GetString2(-1142903987)
-        GetReportExplorerPanel().Controls.Add(GetThirdDesignContainer())
-        GetReportExplorerPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetReportExplorerPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903977))
-        GetReportExplorerPanel().Location = New System.Drawing.Point(1, 23)
-        GetReportExplorerPanel().Name = CallerVerifier.GetString2(-1142646412)
-        GetReportExplorerPanel().OriginalSize = New System.Drawing.Size(374, 75)
-        GetReportExplorerPanel().Size = New System.Drawing.Size(374, 260)
-        GetReportExplorerPanel().Text = CallerVerifier.GetString2(-1142904052)
-        GetThirdDesignContainer().Location = New System.Drawing.Point(0, 0)
-        GetThirdDesignContainer().Name = CallerVerifier.GetString2(-1142646443)
-        GetThirdDesignContainer().Size = New System.Drawing.Size(374, 260)
-        GetThirdDesignContainer().TabIndex = 0
-        GetFieldListPanel().Controls.Add(GetFourthDesignContainer())
-        GetFieldListPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetFieldListPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142904042))
-        GetFieldListPanel().Location = New System.Drawing.Point(1, 23)
-        GetFieldListPanel().Name = CallerVerifier.GetString2(-1142646307)
-        GetFieldListPanel().OriginalSize = New System.Drawing.Size(374, 75)
-        GetFieldListPanel().Size = New System.Drawing.Size(374, 260)
-        GetFieldListPanel().Text = CallerVerifier.GetString2(-1142903613)
-        GetFourthDesignContainer().Location = New System.Drawing.Point(0, 0)
-        GetFourthDesignContainer().Name = CallerVerifier.GetString2(-1142646341)
-        GetFourthDesignContainer().Size = New System.Drawing.Size(374, 260)
-        GetFourthDesignContainer().TabIndex = 0
-        GetFourthDockPanel().ActiveChild = GetPropertyGridPanel()
-        GetFourthDockPanel().Controls.Add(GetPropertyGridPanel())
-        GetFourthDockPanel().Controls.Add(GetReportGalleryPanel())
-        GetFourthDockPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetFourthDockPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903598))
-        GetFourthDockPanel().Location = New System.Drawing.Point(0, 310)
-        GetFourthDockPanel().Name = CallerVerifier.GetString2(-1142903665)
-        GetFourthDockPanel().OriginalSize = New System.Drawing.Size(375, 124)
-        GetFourthDockPanel().Size = New System.Drawing.Size(375, 307)
-        GetFourthDockPanel().Tabbed = True
-        GetFourthDockPanel().Text = CallerVerifier.GetString2(-1142903665)
-        GetPropertyGridPanel().Controls.Add(GetFifthDesignContainer())
-        GetPropertyGridPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetPropertyGridPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903663))
-        GetPropertyGridPanel().Location = New System.Drawing.Point(1, 24)
-        GetPropertyGridPanel().Name = CallerVerifier.GetString2(-1142903730)
-        GetPropertyGridPanel().OriginalSize = New System.Drawing.Size(374, 73)
-        GetPropertyGridPanel().Size = New System.Drawing.Size(374, 256)
-        GetPropertyGridPanel().Text = CallerVerifier.GetString2(-1142903767)
-        GetFifthDesignContainer().Location = New System.Drawing.Point(0, 0)
-        GetFifthDesignContainer().Name = CallerVerifier.GetString2(-1142903752)
-        GetFifthDesignContainer().Size = New System.Drawing.Size(374, 256)
-        GetFifthDesignContainer().TabIndex = 0
-        GetReportGalleryPanel().Controls.Add(GetSixthDesignContainer())
-        GetReportGalleryPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetReportGalleryPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903791))
-        GetReportGalleryPanel().Location = New System.Drawing.Point(1, 24)
-        GetReportGalleryPanel().Name = CallerVerifier.GetString2(-1142903346)
-        GetReportGalleryPanel().OriginalSize = New System.Drawing.Size(374, 73)
-        GetReportGalleryPanel().Size = New System.Drawing.Size(374, 256)
-        GetReportGalleryPanel().Text = CallerVerifier.GetString2(-1142903384)
-        GetSixthDesignContainer().Location = New System.Drawing.Point(0, 0)
-        GetSixthDesignContainer().Name = CallerVerifier.GetString2(-1142903373)
-        GetSixthDesignContainer().Size = New System.Drawing.Size(374, 256)
-        GetSixthDesignContainer().TabIndex = 0
-        GetFirstDockPanel().ActiveChild = GetGroupAndSortPanel()
-        GetFirstDockPanel().Controls.Add(GetGroupAndSortPanel())
-        GetFirstDockPanel().Controls.Add(GetErrorListPanel())
-        GetFirstDockPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom
-        GetFirstDockPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903445))
-        GetFirstDockPanel().Location = New System.Drawing.Point(21, 488)
-        GetFirstDockPanel().Name = CallerVerifier.GetString2(-1142903488)
-        GetFirstDockPanel().OriginalSize = New System.Drawing.Size(200, 200)
-        GetFirstDockPanel().Size = New System.Drawing.Size(834, 200)
-        GetFirstDockPanel().Tabbed = True
-        GetFirstDockPanel().Text = CallerVerifier.GetString2(-1142903488)
-        GetGroupAndSortPanel().Controls.Add(GetDesignContainer())
-        GetGroupAndSortPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetGroupAndSortPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903510))
-        GetGroupAndSortPanel().Location = New System.Drawing.Point(0, 24)
-        GetGroupAndSortPanel().Name = CallerVerifier.GetString2(-1142903545)
-        GetGroupAndSortPanel().OriginalSize = New System.Drawing.Size(54, 149)
-        GetGroupAndSortPanel().Size = New System.Drawing.Size(834, 149)
-        GetGroupAndSortPanel().Text = CallerVerifier.GetString2(-1142903070)
-        GetDesignContainer().Location = New System.Drawing.Point(0, 0)
-        GetDesignContainer().Name = CallerVerifier.GetString2(-1142903051)
-        GetDesignContainer().Size = New System.Drawing.Size(834, 149)
-        GetDesignContainer().TabIndex = 0
-        GetErrorListPanel().Controls.Add(GetSecondDesignContainer())
-        GetErrorListPanel().Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
-        GetErrorListPanel().ID = New System.Guid(CallerVerifier.GetString2(-1142903122))
-        GetErrorListPanel().Location = New System.Drawing.Point(0, 24)
-        GetErrorListPanel().Name = CallerVerifier.GetString2(-1142903141)
-        GetErrorListPanel().OriginalSize = New System.Drawing.Size(54, 149)
-        GetErrorListPanel().Size = New System.Drawing.Size(834, 149)
-        GetErrorListPanel().Text = CallerVerifier.GetString2(-1142903199)
-        GetSecondDesignContainer().Location = New System.Drawing.Point(0, 0)
-        GetSecondDesignContainer().Name = CallerVerifier.GetString2(-1142903180)
-        GetSecondDesignContainer().Size = New System.Drawing.Size(834, 149)
-        GetSecondDesignContainer().TabIndex = 0
+        Me.topDock.CausesValidation = False
+        Me.topDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me.topDock.Location = New System.Drawing.Point(0, 0)
+        Me.topDock.Manager = DesignBarManager()
+        Me.topDock.Size = New System.Drawing.Size(1230, 71)
+        Me.bottomDock.CausesValidation = False
+        Me.bottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.bottomDock.Location = New System.Drawing.Point(0, 688)
+        Me.bottomDock.Manager = DesignBarManager()
+        Me.bottomDock.Size = New System.Drawing.Size(1230, 22)
+        Me.leftDock.CausesValidation = False
+        Me.leftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me.leftDock.Location = New System.Drawing.Point(0, 71)
+        Me.leftDock.Manager = DesignBarManager()
+        Me.leftDock.Size = New System.Drawing.Size(21, 617)
+        Me.rightDock.CausesValidation = False
+        Me.rightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me.rightDock.Location = New System.Drawing.Point(1230, 71)
+        Me.rightDock.Manager = DesignBarManager()
+        Me.rightDock.Size = New System.Drawing.Size(0, 617)
+        Me.dockManager.Form = Me
+        Me.dockManager.ImageStream = CType(resources.GetObject(CallerVerifier.GetString2(-1142903870)), DevExpress.Utils.ImageCollectionStreamer)
+        Me.dockManager.MenuManager = DesignBarManager()
+        Me.dockManager.RootPanels.AddRange(New DevExpress.XtraBars.Docking.DockPanel() {Me.outlinePanel, Me.firstDockPanel})
+        Me.dockManager.TopZIndexControls.AddRange(New String() {CallerVerifier.GetString2(-1142647193), CallerVerifier.GetString2(-1142647202), CallerVerifier.GetString2(-1142647293), CallerVerifier.GetString2(-1142646810), CallerVerifier.GetString2(-1142646817), CallerVerifier.GetString2(-1142646862), CallerVerifier.GetString2(-1142646943), CallerVerifier.GetString2(-1142646958), CallerVerifier.GetString2(-1142647015), CallerVerifier.GetString2(-1142646584), CallerVerifier.GetString2(-1142646617), CallerVerifier.GetString2(-1142646662)})
+        Me.outlinePanel.Controls.Add(Me.searchPanel)
+        Me.outlinePanel.Controls.Add(Me.fourthDockPanel)
+        Me.outlinePanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Right
+        Me.outlinePanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903877))
+        Me.outlinePanel.Location = New System.Drawing.Point(855, 71)
+        Me.outlinePanel.Name = CallerVerifier.GetString2(-1142646754)
+        Me.outlinePanel.OriginalSize = New System.Drawing.Size(375, 200)
+        Me.outlinePanel.Size = New System.Drawing.Size(375, 617)
+        Me.outlinePanel.Text = CallerVerifier.GetString2(-1142646754)
+        Me.searchPanel.ActiveChild = Me.reportExplorerPanel
+        Me.searchPanel.Controls.Add(Me.reportExplorerPanel)
+        Me.searchPanel.Controls.Add(Me.fieldListPanel)
+        Me.searchPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.searchPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903920))
+        Me.searchPanel.Location = New System.Drawing.Point(0, 0)
+        Me.searchPanel.Name = CallerVerifier.GetString2(-1142903987)
+        Me.searchPanel.OriginalSize = New System.Drawing.Size(375, 125)
+        Me.searchPanel.Size = New System.Drawing.Size(375, 310)
+        Me.searchPanel.Tabbed = True
+        Me.searchPanel.Text = CallerVerifier.GetString2(-1142903987)
+        Me.reportExplorerPanel.Controls.Add(Me.errorListContainer)
+        Me.reportExplorerPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.reportExplorerPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903977))
+        Me.reportExplorerPanel.Location = New System.Drawing.Point(1, 23)
+        Me.reportExplorerPanel.Name = CallerVerifier.GetString2(-1142646412)
+        Me.reportExplorerPanel.OriginalSize = New System.Drawing.Size(374, 75)
+        Me.reportExplorerPanel.Size = New System.Drawing.Size(374, 260)
+        Me.reportExplorerPanel.Text = CallerVerifier.GetString2(-1142904052)
+        Me.errorListContainer.Location = New System.Drawing.Point(0, 0)
+        Me.errorListContainer.Name = CallerVerifier.GetString2(-1142646443)
+        Me.errorListContainer.Size = New System.Drawing.Size(374, 260)
+        Me.errorListContainer.TabIndex = 0
+        Me.fieldListPanel.Controls.Add(Me.reportExplorerContainer)
+        Me.fieldListPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.fieldListPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142904042))
+        Me.fieldListPanel.Location = New System.Drawing.Point(1, 23)
+        Me.fieldListPanel.Name = CallerVerifier.GetString2(-1142646307)
+        Me.fieldListPanel.OriginalSize = New System.Drawing.Size(374, 75)
+        Me.fieldListPanel.Size = New System.Drawing.Size(374, 260)
+        Me.fieldListPanel.Text = CallerVerifier.GetString2(-1142903613)
+        Me.reportExplorerContainer.Location = New System.Drawing.Point(0, 0)
+        Me.reportExplorerContainer.Name = CallerVerifier.GetString2(-1142646341)
+        Me.reportExplorerContainer.Size = New System.Drawing.Size(374, 260)
+        Me.reportExplorerContainer.TabIndex = 0
+        Me.fourthDockPanel.ActiveChild = Me.propertyGridPanel
+        Me.fourthDockPanel.Controls.Add(Me.propertyGridPanel)
+        Me.fourthDockPanel.Controls.Add(Me.reportGalleryPanel)
+        Me.fourthDockPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.fourthDockPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903598))
+        Me.fourthDockPanel.Location = New System.Drawing.Point(0, 310)
+        Me.fourthDockPanel.Name = CallerVerifier.GetString2(-1142903665)
+        Me.fourthDockPanel.OriginalSize = New System.Drawing.Size(375, 124)
+        Me.fourthDockPanel.Size = New System.Drawing.Size(375, 307)
+        Me.fourthDockPanel.Tabbed = True
+        Me.fourthDockPanel.Text = CallerVerifier.GetString2(-1142903665)
+        Me.propertyGridPanel.Controls.Add(Me.fifthDesignContainer)
+        Me.propertyGridPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.propertyGridPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903663))
+        Me.propertyGridPanel.Location = New System.Drawing.Point(1, 24)
+        Me.propertyGridPanel.Name = CallerVerifier.GetString2(-1142903730)
+        Me.propertyGridPanel.OriginalSize = New System.Drawing.Size(374, 73)
+        Me.propertyGridPanel.Size = New System.Drawing.Size(374, 256)
+        Me.propertyGridPanel.Text = CallerVerifier.GetString2(-1142903767)
+        Me.fifthDesignContainer.Location = New System.Drawing.Point(0, 0)
+        Me.fifthDesignContainer.Name = CallerVerifier.GetString2(-1142903752)
+        Me.fifthDesignContainer.Size = New System.Drawing.Size(374, 256)
+        Me.fifthDesignContainer.TabIndex = 0
+        Me.reportGalleryPanel.Controls.Add(Me.fieldListContainer)
+        Me.reportGalleryPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.reportGalleryPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903791))
+        Me.reportGalleryPanel.Location = New System.Drawing.Point(1, 24)
+        Me.reportGalleryPanel.Name = CallerVerifier.GetString2(-1142903346)
+        Me.reportGalleryPanel.OriginalSize = New System.Drawing.Size(374, 73)
+        Me.reportGalleryPanel.Size = New System.Drawing.Size(374, 256)
+        Me.reportGalleryPanel.Text = CallerVerifier.GetString2(-1142903384)
+        Me.fieldListContainer.Location = New System.Drawing.Point(0, 0)
+        Me.fieldListContainer.Name = CallerVerifier.GetString2(-1142903373)
+        Me.fieldListContainer.Size = New System.Drawing.Size(374, 256)
+        Me.fieldListContainer.TabIndex = 0
+        Me.firstDockPanel.ActiveChild = Me.groupAndSortPanel
+        Me.firstDockPanel.Controls.Add(Me.groupAndSortPanel)
+        Me.firstDockPanel.Controls.Add(Me.errorListPanel)
+        Me.firstDockPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom
+        Me.firstDockPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903445))
+        Me.firstDockPanel.Location = New System.Drawing.Point(21, 488)
+        Me.firstDockPanel.Name = CallerVerifier.GetString2(-1142903488)
+        Me.firstDockPanel.OriginalSize = New System.Drawing.Size(200, 200)
+        Me.firstDockPanel.Size = New System.Drawing.Size(834, 200)
+        Me.firstDockPanel.Tabbed = True
+        Me.firstDockPanel.Text = CallerVerifier.GetString2(-1142903488)
+        Me.groupAndSortPanel.Controls.Add(Me.designContainer)
+        Me.groupAndSortPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.groupAndSortPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903510))
+        Me.groupAndSortPanel.Location = New System.Drawing.Point(0, 24)
+        Me.groupAndSortPanel.Name = CallerVerifier.GetString2(-1142903545)
+        Me.groupAndSortPanel.OriginalSize = New System.Drawing.Size(54, 149)
+        Me.groupAndSortPanel.Size = New System.Drawing.Size(834, 149)
+        Me.groupAndSortPanel.Text = CallerVerifier.GetString2(-1142903070)
+        Me.designContainer.Location = New System.Drawing.Point(0, 0)
+        Me.designContainer.Name = CallerVerifier.GetString2(-1142903051)
+        Me.designContainer.Size = New System.Drawing.Size(834, 149)
+        Me.designContainer.TabIndex = 0
+        Me.errorListPanel.Controls.Add(Me.reportGalleryContainer)
+        Me.errorListPanel.Dock = DevExpress.XtraBars.Docking.DockingStyle.Fill
+        Me.errorListPanel.ID = New System.Guid(CallerVerifier.GetString2(-1142903122))
+        Me.errorListPanel.Location = New System.Drawing.Point(0, 24)
+        Me.errorListPanel.Name = CallerVerifier.GetString2(-1142903141)
+        Me.errorListPanel.OriginalSize = New System.Drawing.Size(54, 149)
+        Me.errorListPanel.Size = New System.Drawing.Size(834, 149)
+        Me.errorListPanel.Text = CallerVerifier.GetString2(-1142903199)
+        Me.reportGalleryContainer.Location = New System.Drawing.Point(0, 0)
+        Me.reportGalleryContainer.Name = CallerVerifier.GetString2(-1142903180)
+        Me.reportGalleryContainer.Size = New System.Drawing.Size(834, 149)
+        Me.reportGalleryContainer.TabIndex = 0
         MdiController().ContainerControl = Nothing
         xrDesignPanelListener1.DesignControl = DesignBarManager()
-        xrDesignPanelListener2.DesignControl = GetDockManager()
-        xrDesignPanelListener3.DesignControl = GetFieldListPanel()
-        xrDesignPanelListener4.DesignControl = GetPropertyGridPanel()
-        xrDesignPanelListener5.DesignControl = GetReportExplorerPanel()
-        xrDesignPanelListener6.DesignControl = GetReportGalleryPanel()
-        xrDesignPanelListener7.DesignControl = GetGroupAndSortPanel()
-        xrDesignPanelListener8.DesignControl = GetErrorListPanel()
+        xrDesignPanelListener2.DesignControl = Me.dockManager
+        xrDesignPanelListener3.DesignControl = Me.fieldListPanel
+        xrDesignPanelListener4.DesignControl = Me.propertyGridPanel
+        xrDesignPanelListener5.DesignControl = Me.reportExplorerPanel
+        xrDesignPanelListener6.DesignControl = Me.reportGalleryPanel
+        xrDesignPanelListener7.DesignControl = Me.groupAndSortPanel
+        xrDesignPanelListener8.DesignControl = Me.errorListPanel
         MdiController().DesignPanelListeners.AddRange(New DevExpress.XtraReports.UserDesigner.XRDesignPanelListener() {xrDesignPanelListener1, xrDesignPanelListener2, xrDesignPanelListener3, xrDesignPanelListener4, xrDesignPanelListener5, xrDesignPanelListener6, xrDesignPanelListener7, xrDesignPanelListener8})
         MdiController().Form = Me
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1230, 710)
-        Me.Controls.Add(GetFirstDockPanel())
-        Me.Controls.Add(GetSecondDockPanel())
-        Me.Controls.Add(GetLeftDockControl())
-        Me.Controls.Add(GetRightDockControl())
-        Me.Controls.Add(GetBottomDockControl())
-        Me.Controls.Add(GetTopDockControl())
+        Me.Controls.Add(Me.firstDockPanel)
+        Me.Controls.Add(Me.outlinePanel)
+        Me.Controls.Add(Me.leftDock)
+        Me.Controls.Add(Me.rightDock)
+        Me.Controls.Add(Me.bottomDock)
+        Me.Controls.Add(Me.topDock)
         Me.Name = CallerVerifier.GetString2(-1142903256)
         Me.Text = CallerVerifier.GetString2(-1142903256)
         CType(DesignBarManager(), System.ComponentModel.ISupportInitialize).EndInit()
         CType(RecentlyUsedFontsCombo(), System.ComponentModel.ISupportInitialize).EndInit()
         CType(RepositoryFontSizeCombo(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetSecondRepositoryComboBox(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetDockManager(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetSecondDockPanel().ResumeLayout(False)
-        GetThirdDockPanel().ResumeLayout(False)
-        GetReportExplorerPanel().ResumeLayout(False)
-        GetFieldListPanel().ResumeLayout(False)
-        GetFourthDockPanel().ResumeLayout(False)
-        GetPropertyGridPanel().ResumeLayout(False)
-        GetReportGalleryPanel().ResumeLayout(False)
-        GetFirstDockPanel().ResumeLayout(False)
-        GetGroupAndSortPanel().ResumeLayout(False)
-        GetErrorListPanel().ResumeLayout(False)
+        CType(Me.secondRepositoryComboBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dockManager, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.outlinePanel.ResumeLayout(False)
+        Me.searchPanel.ResumeLayout(False)
+        Me.reportExplorerPanel.ResumeLayout(False)
+        Me.fieldListPanel.ResumeLayout(False)
+        Me.fourthDockPanel.ResumeLayout(False)
+        Me.propertyGridPanel.ResumeLayout(False)
+        Me.reportGalleryPanel.ResumeLayout(False)
+        Me.firstDockPanel.ResumeLayout(False)
+        Me.groupAndSortPanel.ResumeLayout(False)
+        Me.errorListPanel.ResumeLayout(False)
         CType(MdiController(), System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

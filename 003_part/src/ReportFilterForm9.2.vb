@@ -39,7 +39,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 
 			Me.ClampEndDate()
 
-			Me.GetTitleLabel().Text = Me._formTitle
+			Me.CaptionLabel02.Text = Me._formTitle
 
 			Dim firstFilter As String = String.Empty
 
@@ -52,42 +52,42 @@ Partial Public NotInheritable Class ReportFilterForm9
 
 			' The query text is stored in the list's Tag and read back from Tag by the binder on
 			' the next line.
-			Me.GetFirstChoiceList().Tag = CallerVerifier.GetString2(-1145007889) + CStr(IIf(firstFilter.Length > 0, CallerVerifier.GetString2(-1144841228) + firstFilter + CallerVerifier.GetString2(-1144051193), String.Empty)) + CallerVerifier.GetString2(-1144841308)
+			Me.ChoiceList03.Tag = CallerVerifier.GetString2(-1145007889) + CStr(IIf(firstFilter.Length > 0, CallerVerifier.GetString2(-1144841228) + firstFilter + CallerVerifier.GetString2(-1144051193), String.Empty)) + CallerVerifier.GetString2(-1144841308)
 
-			GridHelper.BindCheckedComboBoxToQuery(Me.GetFirstChoiceList(), CStr(Me.GetFirstChoiceList().Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
+			GridHelper.BindCheckedComboBoxToQuery(Me.ChoiceList03, CStr(Me.ChoiceList03.Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
 
 			' DataAccess.ControlTypeName is shared and reassigned before each query in this form.
 			' Each assignment must sit directly before the call that reads it, or that call runs
 			' the previous list's query.
 			DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704878) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144100262)
 
-			Me.GetFirstChoiceList().EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+			Me.ChoiceList03.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
 
-			Me.GetFirstChoiceList().RefreshEditValue()
+			Me.ChoiceList03.RefreshEditValue()
 
-			Me.GetChoiceList18().Tag = CallerVerifier.GetString2(-1143704963)
+			Me.ChoiceList18.Tag = CallerVerifier.GetString2(-1143704963)
 
-			GridHelper.BindCheckedComboBoxToQuery(Me.GetChoiceList18(), CStr(Me.GetChoiceList18().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
+			GridHelper.BindCheckedComboBoxToQuery(Me.ChoiceList18, CStr(Me.ChoiceList18.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
 
 			' This list and GetChoiceList32 start with every item checked. The other lists are
 			' preselected from a query result.
-			Me.GetChoiceList18().CheckAll()
+			Me.ChoiceList18.CheckAll()
 
-			Me.GetChoiceList27().Tag = CallerVerifier.GetString2(-1143704616)
+			Me.ChoiceList27.Tag = CallerVerifier.GetString2(-1143704616)
 
-			GridHelper.BindCheckedComboBoxToQuery(Me.GetChoiceList27(), CStr(Me.GetChoiceList27().Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144123753))
+			GridHelper.BindCheckedComboBoxToQuery(Me.ChoiceList27, CStr(Me.ChoiceList27.Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144123753))
 
 			DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704742) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144100262)
 
-			Me.GetChoiceList27().EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+			Me.ChoiceList27.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
 
-			Me.GetChoiceList27().RefreshEditValue()
+			Me.ChoiceList27.RefreshEditValue()
 
-			Me.GetChoiceList32().Tag = CallerVerifier.GetString2(-1143704327)
+			Me.ChoiceList32.Tag = CallerVerifier.GetString2(-1143704327)
 
-			GridHelper.BindCheckedComboBoxToQuery(Me.GetChoiceList32(), CStr(Me.GetChoiceList32().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
+			GridHelper.BindCheckedComboBoxToQuery(Me.ChoiceList32, CStr(Me.ChoiceList32.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
 
-			Me.GetChoiceList32().CheckAll()
+			Me.ChoiceList32.CheckAll()
 
 			Dim secondFilter As String = String.Empty
 
@@ -95,15 +95,15 @@ Partial Public NotInheritable Class ReportFilterForm9
 				secondFilter = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144841371), String.Empty).ToString.Replace(Chr(59), Chr(44))
 			End If
 
-			Me.GetChoiceList29().Tag = CallerVerifier.GetString2(-1145008215) + CStr(IIf(secondFilter.Length > 0, CallerVerifier.GetString2(-1144841013) + secondFilter + CallerVerifier.GetString2(-1144051193), String.Empty)) + CallerVerifier.GetString2(-1144841051)
+			Me.ChoiceList29.Tag = CallerVerifier.GetString2(-1145008215) + CStr(IIf(secondFilter.Length > 0, CallerVerifier.GetString2(-1144841013) + secondFilter + CallerVerifier.GetString2(-1144051193), String.Empty)) + CallerVerifier.GetString2(-1144841051)
 
-			GridHelper.BindCheckedComboBoxToQuery(Me.GetChoiceList29(), CStr(Me.GetChoiceList29().Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
+			GridHelper.BindCheckedComboBoxToQuery(Me.ChoiceList29, CStr(Me.ChoiceList29.Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
 
 			DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704484) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144100262)
 
-			Me.GetChoiceList29().EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+			Me.ChoiceList29.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
 
-			Me.GetChoiceList29().RefreshEditValue()
+			Me.ChoiceList29.RefreshEditValue()
 
 			Dim thirdFilter As String = String.Empty
 
@@ -111,15 +111,15 @@ Partial Public NotInheritable Class ReportFilterForm9
 				thirdFilter = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143211538), String.Empty).ToString.Replace(Chr(59), Chr(44))
 			End If
 
-			Me.GetChoiceList34().Tag = CallerVerifier.GetString2(-1143704069) + CStr(IIf(thirdFilter.Length > 0, CallerVerifier.GetString2(-1143704174) + thirdFilter + CallerVerifier.GetString2(-1144051193), String.Empty)) + CallerVerifier.GetString2(-1143704254)
+			Me.ChoiceList34.Tag = CallerVerifier.GetString2(-1143704069) + CStr(IIf(thirdFilter.Length > 0, CallerVerifier.GetString2(-1143704174) + thirdFilter + CallerVerifier.GetString2(-1144051193), String.Empty)) + CallerVerifier.GetString2(-1143704254)
 
-			GridHelper.BindCheckedComboBoxToQuery(Me.GetChoiceList34(), CStr(Me.GetChoiceList34().Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144123753))
+			GridHelper.BindCheckedComboBoxToQuery(Me.ChoiceList34, CStr(Me.ChoiceList34.Tag), CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144123753))
 
 			DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704270) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144100262)
 
-			Me.GetChoiceList34().EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+			Me.ChoiceList34.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
 
-			Me.GetChoiceList34().RefreshEditValue()
+			Me.ChoiceList34.RefreshEditValue()
 
 			Me._lastQuery = AppHelper.RemoveFormattingChars(DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1143703843)), CallerVerifier.GetString2(-1144076964))
 
@@ -145,19 +145,19 @@ Partial Public NotInheritable Class ReportFilterForm9
 
 		Try
 			' .Date drops the time part, so only calendar days appear in the captions.
-			Dim startText As String = Format(Me.GetStartDateField().DateTime.Date, CallerVerifier.GetString2(-1143703931))
+			Dim startText As String = Format(Me.DateField07.DateTime.Date, CallerVerifier.GetString2(-1143703931))
 
-			Dim endText As String = Format(Me.GetDateField06().DateTime.Date, CallerVerifier.GetString2(-1143703931))
+			Dim endText As String = Format(Me.DateField06.DateTime.Date, CallerVerifier.GetString2(-1143703931))
 
 			' All four captions share the same prefix, padded value and dates. They differ only in
 			' the final part.
-			Me.GetTextField10().Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703966)
+			Me.TextField10.Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703966)
 
-			Me.GetTextField24().Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703949)
+			Me.TextField24.Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703949)
 
-			Me.GetTextField40().Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703988)
+			Me.TextField40.Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703988)
 
-			Me.GetTextField37().Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703971)
+			Me.TextField37.Text = CallerVerifier.GetString2(-1143703916) + Me._lastQuery + CallerVerifier.GetString2(-1144076964) + startText + CallerVerifier.GetString2(-1144076964) + endText + CallerVerifier.GetString2(-1143703971)
 		Catch ex As System.Exception
 
 			GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143578423) + ex.Message.ToString, 10000)
@@ -220,12 +220,12 @@ Partial Public NotInheritable Class ReportFilterForm9
 
 			If latestDate = CDate(CallerVerifier.GetString2(-1144842496)) Then
 
-				CType(Me.GetDateField06(), TextEdit).BackColor = System.Drawing.Color.AliceBlue
+				CType(Me.DateField06, TextEdit).BackColor = System.Drawing.Color.AliceBlue
 			Else
-				CType(Me.GetDateField06(), TextEdit).BackColor = System.Drawing.Color.Azure
+				CType(Me.DateField06, TextEdit).BackColor = System.Drawing.Color.Azure
 			End If
 
-			Me.GetDateField06().EditValue = latestDate
+			Me.DateField06.EditValue = latestDate
 		Catch
 		End Try
 	End Sub
@@ -284,12 +284,12 @@ Partial Public NotInheritable Class ReportFilterForm9
 
 			If earliestDate = CDate(CallerVerifier.GetString2(-1144841779)) Then
 
-				CType(Me.GetStartDateField(), TextEdit).BackColor = System.Drawing.Color.AliceBlue
+				CType(Me.DateField07, TextEdit).BackColor = System.Drawing.Color.AliceBlue
 			Else
-				CType(Me.GetStartDateField(), TextEdit).BackColor = System.Drawing.Color.Azure
+				CType(Me.DateField07, TextEdit).BackColor = System.Drawing.Color.Azure
 			End If
 
-			Me.GetStartDateField().EditValue = earliestDate
+			Me.DateField07.EditValue = earliestDate
 		Catch
 
 		End Try
@@ -305,19 +305,19 @@ Partial Public NotInheritable Class ReportFilterForm9
 	''' </summary>
 	Private Function ValidateDates() As Boolean
 		Try
-			If Me.GetStartDateField().DateTime = Nothing Then
+			If Me.DateField07.DateTime = Nothing Then
 				XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143491400)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
 				Return False
 			End If
 
-			If Me.GetDateField06().DateTime = Nothing Then
+			If Me.DateField06.DateTime = Nothing Then
 				XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143491565)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
 				Return False
 			End If
 
-			If Me.GetStartDateField().DateTime > Me.GetDateField06().DateTime Then
+			If Me.DateField07.DateTime > Me.DateField06.DateTime Then
 				XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143491210)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
 				Return False
@@ -336,7 +336,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 	Private Sub OnOpenPreviewClick(ByVal sender As Object, ByVal e As EventArgs)
 		' The selector works on GetChoiceList18. It is owned by this form and shown modally, so
 		' this form waits until it closes.
-		Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Me.GetChoiceList18(), String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+		Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Me.ChoiceList18, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
 
 		Me.AddOwnedForm(selectionForm)
 
@@ -352,17 +352,17 @@ Partial Public NotInheritable Class ReportFilterForm9
 		Try
 			Dim checkedCount As Integer
 
-			If Me.GetChoiceList18().EditValue = String.Empty Then
+			If Me.ChoiceList18.EditValue = String.Empty Then
 				checkedCount = 0
 			Else
-				checkedCount = Me.GetChoiceList18().EditValue.ToString().Split(Chr(44)).Length
+				checkedCount = Me.ChoiceList18.EditValue.ToString().Split(Chr(44)).Length
 			End If
 
 			Me._currentPage = checkedCount
 
-			Me.GetCaptionLabel17().Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144368563)), checkedCount)
+			Me.CaptionLabel17.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144368563)), checkedCount)
 
-			Me.GetChoiceList18().RefreshEditValue()
+			Me.ChoiceList18.RefreshEditValue()
 		Catch
 		End Try
 	End Sub
@@ -371,7 +371,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 
 		' Returns True only when every item is checked, which is the state CheckAll leaves on
 		' load.
-		If Me.GetChoiceList18().Properties.Items.Count = Me._currentPage Then
+		If Me.ChoiceList18.Properties.Items.Count = Me._currentPage Then
 			Return True
 		Else
 			Return False
@@ -381,7 +381,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 	Private Function IsSecondListUnchanged() As Boolean
 
 		' Compares the item count with _baselineCount rather than with a checked count.
-		If Me.GetChoiceList32().Properties.Items.Count = Me._baselineCount Then
+		If Me.ChoiceList32.Properties.Items.Count = Me._baselineCount Then
 			Return True
 		Else
 			Return False

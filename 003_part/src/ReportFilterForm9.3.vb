@@ -19,7 +19,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 
         ' _formTitle holds the separator placed between every field of every line. It is read once
         ' here, so editing the box during the run has no effect.
-        _formTitle = txtSeparatore.Text
+        _formTitle = TextField44.Text
 
         Dim itemLine As String
         Dim lineNumber As Integer
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                                 ' includes the line for the second code, even if
                                                 ' that line's own quantity is not zero. The row
                                                 ' still counts in matchCount.
-                                                If Not (chkSkipZeroQty.Checked And detailRow(CallerVerifier.GetString2(-1143703405)) = 0) Then
+                                                If Not (OptionCheck58.Checked And detailRow(CallerVerifier.GetString2(-1143703405)) = 0) Then
 
                                                     ' A detail row can give up to two lines, one per
                                                     ' code column, each with its own quantity column.
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                             ' are already written, the line number is already
                                             ' consumed, and the optional pairs below are still
                                             ' written.
-                                            If Not (chkSkipZeroQty.Checked And totalQty = 0) Then ordersWriter.WriteLine(headerLine)
+                                            If Not (OptionCheck58.Checked And totalQty = 0) Then ordersWriter.WriteLine(headerLine)
 
                                             ' An extra pair of lines is written when both numeric
                                             ' columns are non-zero and the second code is present.

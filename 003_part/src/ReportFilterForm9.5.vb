@@ -24,17 +24,17 @@ Partial Class ReportFilterForm9
             Dim rowId As Integer = 0
             Dim secondReferenceKeys As Object()
             Dim secondDetailKeys As Object()
-            If GetOptionCheck51().Checked Then
+            If OptionCheck51.Checked Then
                 If _dataTableCache2 IsNot Nothing And _dataTableCache4 IsNot Nothing And _dataTableCache3 IsNot Nothing And _dataTableCache1 IsNot Nothing Then
-                    GetProgressBar13().Properties.Step = 1
-                    GetProgressBar13().Properties.PercentView = True
-                    GetProgressBar13().Properties.Maximum = _dataTableCache3.Rows.Count
-                    GetProgressBar13().Properties.Minimum = 0
-                    GetProgressBar13().EditValue = 0
+                    ProgressBar13.Properties.Step = 1
+                    ProgressBar13.Properties.PercentView = True
+                    ProgressBar13.Properties.Maximum = _dataTableCache3.Rows.Count
+                    ProgressBar13.Properties.Minimum = 0
+                    ProgressBar13.EditValue = 0
                     For Each sourceRow As DataRow In _dataTableCache3.Rows
-                        GetProgressBar13().PerformStep()
-                        GetProgressBar13().Update()
-                        GetCaptionLabel12().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143722057)), GetProgressBar13().EditValue, GetProgressBar13().Properties.Maximum)
+                        ProgressBar13.PerformStep()
+                        ProgressBar13.Update()
+                        CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143722057)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
                         If AppHelper.IsNullOrEmptyValue(sourceRow(CallerVerifier.GetString2(-1144227789))) Then
                             _errorText += CallerVerifier.GetString2(-1143722168) & sourceRow(CallerVerifier.GetString2(-1144123753))
                             Return False
@@ -121,20 +121,20 @@ Partial Class ReportFilterForm9
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143721712)), 10000)
                 End If
             End If
-            If GetOptionCheck53().Checked Then
-                GetProgressBar13().Properties.Step = 1
-                GetProgressBar13().Properties.PercentView = True
+            If OptionCheck53.Checked Then
+                ProgressBar13.Properties.Step = 1
+                ProgressBar13.Properties.PercentView = True
                 ' This pass repeats the first one against the other four tables. Its error
                 ' messages come from separate keys, so each pass can word its errors differently.
                 If _dataTableCache11 IsNot Nothing And _dataTableCache13 IsNot Nothing And _dataTableCache12 IsNot Nothing And _dataTableCache10 IsNot Nothing Then
-                    GetProgressBar13().Properties.Maximum = _dataTableCache12.Rows.Count
-                    GetProgressBar13().Properties.Minimum = 0
-                    GetProgressBar13().EditValue = 0
+                    ProgressBar13.Properties.Maximum = _dataTableCache12.Rows.Count
+                    ProgressBar13.Properties.Minimum = 0
+                    ProgressBar13.EditValue = 0
                     For Each sourceRow As DataRow In _dataTableCache12.Rows
-                        GetProgressBar13().PerformStep()
-                        GetProgressBar13().Update()
+                        ProgressBar13.PerformStep()
+                        ProgressBar13.Update()
                         Application.DoEvents()
-                        GetCaptionLabel12().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143721299)), GetProgressBar13().EditValue, GetProgressBar13().Properties.Maximum)
+                        CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143721299)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
                         If AppHelper.IsNullOrEmptyValue(sourceRow(CallerVerifier.GetString2(-1144227789))) Then
                             _errorText += CallerVerifier.GetString2(-1143722168) & sourceRow(CallerVerifier.GetString2(-1144123753))
                             Return False
@@ -198,7 +198,7 @@ Partial Class ReportFilterForm9
         Catch ex As Exception
             ' Only the exception path copies the collected error text into the notes field. After
             ' a validation Return False, the text stays in _errorText.
-            GetNotesField22().Text = _errorText
+            NotesField22.Text = _errorText
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
             Return False
         Finally
@@ -207,11 +207,11 @@ Partial Class ReportFilterForm9
     End Function
 
     Private Sub NormalizeFirstText(sender As Object, e As EventArgs)
-        GetTextField10().Text = AppHelper.BrowseForSaveFile(CallerVerifier.GetString2(-1144130682), GetTextField10().Text)
+        TextField10.Text = AppHelper.BrowseForSaveFile(CallerVerifier.GetString2(-1144130682), TextField10.Text)
     End Sub
 
     Private Sub NormalizeSecondText(sender As Object, e As EventArgs)
-        GetTextField24().Text = AppHelper.BrowseForSaveFile(CallerVerifier.GetString2(-1144130682), GetTextField24().Text)
+        TextField24.Text = AppHelper.BrowseForSaveFile(CallerVerifier.GetString2(-1144130682), TextField24.Text)
     End Sub
 
     ''' <summary>
@@ -232,7 +232,7 @@ Partial Class ReportFilterForm9
     Private Sub OpenPreviewDialog(sender As Object, e As EventArgs)
         ' Adding the picker as an owned form keeps it above this form and closes it along with
         ' this form. ShowDialog blocks until the picker is closed.
-        Dim pickerForm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, GetChoiceList32(), String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+        Dim pickerForm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, ChoiceList32, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         AddOwnedForm(pickerForm)
         pickerForm.ShowDialog()
     End Sub
@@ -243,16 +243,16 @@ Partial Class ReportFilterForm9
             ' An empty edit value counts as 0. Otherwise the count is the number of
             ' comma-separated parts, so "a,b,c" gives 3 and "a,,b" also gives 3, because Split
             ' keeps empty parts.
-            If GetChoiceList32().EditValue = String.Empty Then
+            If ChoiceList32.EditValue = String.Empty Then
                 count = 0
             Else
-                count = GetChoiceList32().EditValue.ToString().Split(","c).Length
+                count = ChoiceList32.EditValue.ToString().Split(","c).Length
             End If
             ' Only this list updates _baselineCount; the other three lists only refresh their
             ' captions.
             _baselineCount = count
-            GetCaptionLabel31().Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144152407)), count)
-            GetChoiceList32().RefreshEditValue()
+            CaptionLabel31.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144152407)), count)
+            ChoiceList32.RefreshEditValue()
         Catch ex As Exception
         End Try
     End Sub
@@ -260,14 +260,14 @@ Partial Class ReportFilterForm9
     Private Sub UpdateSecondaryCount(sender As Object, e As EventArgs)
         Try
             Dim count As Short
-            If GetChoiceList34().EditValue = String.Empty Then
+            If ChoiceList34.EditValue = String.Empty Then
                 count = 0
             Else
                 ' CShort throws above 32767 parts. The empty Catch then leaves the caption
                 ' unchanged.
-                count = CShort(GetChoiceList34().EditValue.ToString().Split(","c).Length)
+                count = CShort(ChoiceList34.EditValue.ToString().Split(","c).Length)
             End If
-            GetCaptionLabel33().Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143359409)), count)
+            CaptionLabel33.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143359409)), count)
         Catch ex As Exception
         End Try
     End Sub
@@ -275,12 +275,12 @@ Partial Class ReportFilterForm9
     Private Sub UpdateTertiaryCount(sender As Object, e As EventArgs)
         Try
             Dim count As Short
-            If GetChoiceList27().EditValue = String.Empty Then
+            If ChoiceList27.EditValue = String.Empty Then
                 count = 0
             Else
-                count = CShort(GetChoiceList27().EditValue.ToString().Split(","c).Length)
+                count = CShort(ChoiceList27.EditValue.ToString().Split(","c).Length)
             End If
-            GetCaptionLabel26().Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143360576)), count)
+            CaptionLabel26.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143360576)), count)
         Catch ex As Exception
         End Try
     End Sub
@@ -288,12 +288,12 @@ Partial Class ReportFilterForm9
     Private Sub UpdateQuaternaryCount(sender As Object, e As EventArgs)
         Try
             Dim count As Short
-            If GetChoiceList29().EditValue = String.Empty Then
+            If ChoiceList29.EditValue = String.Empty Then
                 count = 0
             Else
-                count = CShort(GetChoiceList29().EditValue.ToString().Split(","c).Length)
+                count = CShort(ChoiceList29.EditValue.ToString().Split(","c).Length)
             End If
-            GetCaptionLabel28().Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)), count)
+            CaptionLabel28.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)), count)
         Catch ex As Exception
         End Try
     End Sub

@@ -83,6 +83,5 @@ Partial Class SettingsForm2
     Friend WithEvents lookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookUpEdit11 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents barButtonItem3 As DevExpress.XtraBars.BarButtonItem
 
 End Class

@@ -1,7 +1,6 @@
 Partial Class SettingsForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _barButtonItem3 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _groupControl16 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label27 As System.Windows.Forms.Label
     Friend WithEvents _label28 As System.Windows.Forms.Label
@@ -19,35 +18,24 @@ Partial Class SettingsForm2
     Friend WithEvents txtAliasDisplay As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl31 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtAliasItmcode As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl118 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceSaleMin As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl113 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceSaleMax As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl114 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceBuyDF As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl35 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceBuyCT As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl36 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPricePV As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl117 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceCTML As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl116 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceDF As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl115 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit32 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl120 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceAgency As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl121 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceNPP As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl122 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceHotNPP As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl43 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceLevel1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl44 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceLevel2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl125 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPriceLevel3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl126 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents gcAdShop As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _colorEdit16 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents lblBackgroundColor As System.Windows.Forms.Label
@@ -59,9 +47,7 @@ Partial Class SettingsForm2
     Friend WithEvents spnPercentDisCountCT As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents lblPriceCT As System.Windows.Forms.Label
     Friend WithEvents lblPriceCTCurrency As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl124 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit40 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl127 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents btnPriceNPP As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents chkIsNotDiscount As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents txtPriceFinal As DevExpress.XtraEditors.TextEdit

@@ -1,14 +1,7 @@
 Partial NotInheritable Class SettingsForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents onglet_dash As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents onglet_dash_txt As DevExpress.XtraEditors.TextEdit
     Friend WithEvents simpleButton10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents onglet_dashtxt4 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents onglet_dashtxt3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents onglet_dashtxt2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents onglet_dashtxt1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents onglet_dash_lab As DevExpress.XtraEditors.TextEdit
     Friend WithEvents simpleButton13 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit49 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents simpleButton14 As DevExpress.XtraEditors.SimpleButton
@@ -16,15 +9,12 @@ Partial NotInheritable Class SettingsForm2
     Friend WithEvents simpleButton15 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit51 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label45 As System.Windows.Forms.Label
-    Friend WithEvents lang_cmb As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents simpleButton16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit52 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents appli As DevExpress.XtraEditors.LabelControl
     Friend WithEvents groupControl19 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents labelControl53 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents simpleButton17 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit53 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents bestwebvendu As DevExpress.XtraEditors.LabelControl
     Friend WithEvents simpleButton18 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit54 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl55 As DevExpress.XtraEditors.LabelControl

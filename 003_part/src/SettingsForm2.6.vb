@@ -436,7 +436,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit19.EditValue = root.Element(CallerVerifier.GetString2(-1144261547)).Value
+            _textEdit19.EditValue = root.Element(CallerVerifier.GetString2(-1144261547)).Value
         Catch ex As Exception
         End Try
 
@@ -851,17 +851,17 @@ Partial Public NotInheritable Class SettingsForm2
 
 
         Try
-            CheckEdit4.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070579)).Value)
+            _checkEdit4.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070579)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit5.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070575)).Value)
+            _checkEdit5.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070575)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit6.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070599)).Value)
+            _checkEdit6.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070599)).Value)
         Catch ex As Exception
         End Try
 
@@ -881,12 +881,12 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            CheckEdit7.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070260)).Value)
+            _checkEdit7.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070260)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit8.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070249)).Value)
+            _checkEdit8.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070249)).Value)
         Catch ex As Exception
         End Try
 
@@ -931,7 +931,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            LookUpEdit5.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069956)).Value)
+            _lookUpEdit5.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069956)).Value)
         Catch ex As Exception
         End Try
 
@@ -994,7 +994,7 @@ Partial Public NotInheritable Class SettingsForm2
 
 
         Try
-            TextEdit12.Text = root.Element(CallerVerifier.GetString2(-1143069757)).Value
+            _textEdit12.Text = root.Element(CallerVerifier.GetString2(-1143069757)).Value
         Catch ex As Exception
         End Try
 
@@ -1014,7 +1014,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit13.Text = root.Element(CallerVerifier.GetString2(-1143069843)).Value
+            _textEdit13.Text = root.Element(CallerVerifier.GetString2(-1143069843)).Value
         Catch ex As Exception
         End Try
 
@@ -1044,7 +1044,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit14.Text = root.Element(CallerVerifier.GetString2(-1143070226)).Value
+            _textEdit14.Text = root.Element(CallerVerifier.GetString2(-1143070226)).Value
         Catch ex As Exception
         End Try
 
@@ -1085,7 +1085,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            LookUpEdit8.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069507)).Value)
+            _lookUpEdit8.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069507)).Value)
         Catch ex As Exception
         End Try
 
@@ -1418,7 +1418,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit15.Text = root.Element(CallerVerifier.GetString2(-1143068359)).Value
+            _textEdit15.Text = root.Element(CallerVerifier.GetString2(-1143068359)).Value
         Catch ex As Exception
         End Try
 
@@ -1442,7 +1442,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit16.Text = root.Element(CallerVerifier.GetString2(-1143068148)).Value
+            _textEdit16.Text = root.Element(CallerVerifier.GetString2(-1143068148)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1757,7 +1757,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit20.EditValue = root.Element(CallerVerifier.GetString2(-1143066698)).Value
+            _textEdit20.EditValue = root.Element(CallerVerifier.GetString2(-1143066698)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1765,7 +1765,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit21.EditValue = root.Element(CallerVerifier.GetString2(-1143066753)).Value
+            _textEdit21.EditValue = root.Element(CallerVerifier.GetString2(-1143066753)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1895,7 +1895,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                TextEdit17.Text = root.Element(CallerVerifier.GetString2(-1143066260)).Value
+                _textEdit17.Text = root.Element(CallerVerifier.GetString2(-1143066260)).Value
             Catch ex As Exception
             End Try
             Try
@@ -1923,7 +1923,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                LookUpEdit9.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143066359)).Value)
+                _lookUpEdit9.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143066359)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1931,7 +1931,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                TextEdit18.Text = root.Element(CallerVerifier.GetString2(-1143065883)).Value
+                _textEdit18.Text = root.Element(CallerVerifier.GetString2(-1143065883)).Value
             Catch ex As Exception
             End Try
             Try

@@ -1,25 +1,14 @@
 Partial Public NotInheritable Class SettingsForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents CE_BarkodTamamenYapistirIsareti As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents ChEd_BarkodTamamenYapistirIsareti As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents SE_BarkodTamamenYapistirIsareti As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents TE_BarkodTamamenYapistirIsaretinden_Sonra As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl103 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents textEdit82 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl102 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TE_BarkodTamamenYapisma As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ChEd_BarkodTamamenYapisma As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents XtraTabPage13 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents checkEdit20 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents TE_RastgelePart As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl139 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TE_TUMU_Part As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl132 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents simpleButton43 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents PnlControl7 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents L_Renk_Secildi As System.Windows.Forms.Label
     Friend WithEvents LookupEdit5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents colorEdit27 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents label66 As System.Windows.Forms.Label
@@ -35,11 +24,9 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents textEdit87 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl83 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents simpleButton44 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TE_RenkListesi_RenkNoKodu As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl84 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents groupControl28 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents textEdit89 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TE_RenkListesi_ListedeGorunecekRenk As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl51 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl87 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents simpleButton45 As DevExpress.XtraEditors.SimpleButton

@@ -50,7 +50,6 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents textEdit100 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl99 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label76 As System.Windows.Forms.Label
-    Friend WithEvents lookUpEdit51 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents spinEdit45 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label77 As System.Windows.Forms.Label
     Friend WithEvents spinEdit46 As DevExpress.XtraEditors.SpinEdit

@@ -858,6 +858,31 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents _labelControl154 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _simpleButton81 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEdit174 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents barButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lookUpEdit51 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents onglet_dash As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents onglet_dash_txt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents onglet_dashtxt4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents onglet_dashtxt3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents onglet_dashtxt2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents onglet_dashtxt1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents onglet_dash_lab As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lang_cmb As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents appli As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents bestwebvendu As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CE_BarkodTamamenYapistirIsareti As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents ChEd_BarkodTamamenYapistirIsareti As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SE_BarkodTamamenYapistirIsareti As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents TE_BarkodTamamenYapistirIsaretinden_Sonra As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TE_BarkodTamamenYapisma As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ChEd_BarkodTamamenYapisma As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents XtraTabPage13 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TE_RastgelePart As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TE_TUMU_Part As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PnlControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents L_Renk_Secildi As System.Windows.Forms.Label
+    Friend WithEvents TE_RenkListesi_RenkNoKodu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TE_RenkListesi_ListedeGorunecekRenk As DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
     ''' Holds a lookup key waiting to be applied. Class-level Dim makes this a Private field. A

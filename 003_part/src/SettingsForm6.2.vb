@@ -20,17 +20,17 @@ Partial Public NotInheritable Class SettingsForm6
 
             ' The composed source text is stored in Tag and read back from there, so Tag always
             ' matches what the lookup was bound with.
-            LookUpEdit5.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit5, CStr(LookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit5.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit5, CStr(_lookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit6.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit6, CStr(LookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit6.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit6, CStr(_lookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit7.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit7, CStr(LookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit7.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit7, CStr(_lookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit8.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit8, CStr(LookUpEdit8.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit8.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit8, CStr(_lookUpEdit8.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
             SortLookup.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
             GridHelper.BindLookUpFromFile(SortLookup, CStr(SortLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
@@ -65,8 +65,8 @@ Partial Public NotInheritable Class SettingsForm6
             ModeLookup.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             GridHelper.BindLookUpFromFile(ModeLookup, CStr(ModeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit9.Tag = CallerVerifier.GetString2(-1142428469) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
-            GridHelper.BindLookUpFromFile(LookUpEdit9, CStr(LookUpEdit9.Tag), CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
+            _lookUpEdit9.Tag = CallerVerifier.GetString2(-1142428469) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
+            GridHelper.BindLookUpFromFile(_lookUpEdit9, CStr(_lookUpEdit9.Tag), CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
 
             LookupChoice01.Tag = CallerVerifier.GetString2(-1144245501) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144246381), String.Empty, False) & CallerVerifier.GetString2(-1144245108)
             GridHelper.BindLookUpFromFile(LookupChoice01, CStr(LookupChoice01.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242360), String.Empty, False, 12)
@@ -134,8 +134,8 @@ Partial Public NotInheritable Class SettingsForm6
             ' The view's columns are looked up by name only after binding, so the data source must
             ' be set first.
             GetGrid1.DataSource = dt
-            GridView1.Columns(CallerVerifier.GetString2(-1144325792)).Width = 200
-            GridView1.Columns(CallerVerifier.GetString2(-1144325805)).Width = 200
+            _gridView1.Columns(CallerVerifier.GetString2(-1144325792)).Width = 200
+            _gridView1.Columns(CallerVerifier.GetString2(-1144325805)).Width = 200
 
             ' The combo editors are attached before any rows are added.
             SetupItemComboColumns()
@@ -156,10 +156,10 @@ Partial Public NotInheritable Class SettingsForm6
 
                         ' AddNewRow focuses the new row, so FocusedRowHandle targets it.
                         ' UpdateCurrentRow then commits it before the next entry.
-                        GridView1.AddNewRow()
-                        GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144325792)), leftPart)
-                        GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144325805)), rightPart)
-                        GridView1.UpdateCurrentRow()
+                        _gridView1.AddNewRow()
+                        _gridView1.SetRowCellValue(_gridView1.FocusedRowHandle, _gridView1.Columns(CallerVerifier.GetString2(-1144325792)), leftPart)
+                        _gridView1.SetRowCellValue(_gridView1.FocusedRowHandle, _gridView1.Columns(CallerVerifier.GetString2(-1144325805)), rightPart)
+                        _gridView1.UpdateCurrentRow()
                     End If
                 End If
             Next
@@ -183,8 +183,8 @@ Partial Public NotInheritable Class SettingsForm6
                 Call GridHelper.FillRepositoryComboBoxItems(_comboBoxItem, names, True, 12)
 
                 GetGrid1.RepositoryItems.Add(_comboBoxItem)
-                GridView1.Columns(CallerVerifier.GetString2(-1144325792)).ColumnEdit = _comboBoxItem
-                GridView1.Columns(CallerVerifier.GetString2(-1144325805)).ColumnEdit = _comboBoxItem
+                _gridView1.Columns(CallerVerifier.GetString2(-1144325792)).ColumnEdit = _comboBoxItem
+                _gridView1.Columns(CallerVerifier.GetString2(-1144325805)).ColumnEdit = _comboBoxItem
             End If
         Catch
         End Try

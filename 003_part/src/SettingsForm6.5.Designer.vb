@@ -31,7 +31,6 @@ Partial NotInheritable Class SettingsForm6
     Friend WithEvents OptionCheck06 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CaptionLabel11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents LabelControl107 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SectionGroup03 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents OptionCheck07 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ResultsGrid01 As DevExpress.XtraGrid.GridControl

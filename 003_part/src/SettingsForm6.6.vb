@@ -79,9 +79,9 @@ Partial Public NotInheritable Class SettingsForm6
 
             ' Each field changes only when its output is neither null nor empty. Otherwise the
             ' text already in the box stays.
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value) Then GetTextEdit52().Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value)
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value) Then GetTextEdit62().Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value)
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value) Then GetTextEdit7().Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value)
+            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value) Then _textEdit52.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value)
+            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value) Then _textEdit62.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value)
+            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value) Then _textEdit7.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value)
             If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value) Then txtWeb().Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value)
 
             ' Only DBNull is filtered here. An empty string leaves iProses empty, so no alert is
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
-        If xtcMain().SelectedTabPage Is GetTabPage2() Then
+        If xtcMain().SelectedTabPage Is _tabPage2 Then
             ' The group is only hidden here, never shown again, so it stays hidden for the rest of
             ' this form's life.
             If CBool(LicenseManager.IsSeatFree()) Then

@@ -165,7 +165,7 @@ Partial Public NotInheritable Class WooCommerceSync
             DataAccess.AddBoolColumn(CategoryTable, CallerVerifier.GetString2(-1144109796), False, -1, False)
             '
             Dim CategoryList As New List(Of WooCommerceNET.WooCommerce.v3.ProductCategory)
-            CategoryList = Await WooCommerceSync.GetAllCategoriesAsync(WooService, 100)
+            CategoryList = Await WooCommerceSync.GetCategoriesAsync(WooService, 100)
             '
             Dim CategoryListTable As DataTable = WooCommerceSync.BuildProductTable(CategoryList)
             If CategoryListTable Is Nothing Then

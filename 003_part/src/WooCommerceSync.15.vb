@@ -146,7 +146,7 @@ Partial Public NotInheritable Class WooCommerceSync
             Dim AttributeTable As DataTable = DataAccess2.FillDataTable(Description, CallerVerifier.GetString2(-1143794837))
 
             Dim ProductCategories As New List(Of ProductCategory)
-            ProductCategories = Await GetParentCategoriesAsync(WooObject, 100)
+            ProductCategories = Await GetCategoriesAsync(WooObject, 100)
 
             Dim LinkTable = BuildProductTable(ProductCategories)
             If LinkTable Is Nothing Then

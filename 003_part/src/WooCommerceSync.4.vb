@@ -397,13 +397,6 @@ Partial Public NotInheritable Class WooCommerceSync
         Return Await wcObject.Attribute.GetAll(New Dictionary(Of String, String) From {{"page", page.ToString()}})
     End Function
     ''' <summary>
-    ''' Same paging and error rules as GetAttributeTermsAsync.
-    ''' </summary>
-    Public Shared Async Function GetCustomersAsync(wcObject As v3.WCObject, page As Integer) As Task(Of List(Of v3.Customer))
-
-        Return Await wcObject.Customer.GetAll(New Dictionary(Of String, String) From {{"page", page.ToString()}})
-    End Function
-    ''' <summary>
     ''' Matching is exact and case-sensitive. Any label not listed comes back unchanged, so shop
     ''' field names can be passed straight through.
     ''' </summary>

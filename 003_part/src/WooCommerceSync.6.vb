@@ -106,7 +106,7 @@ Partial Public NotInheritable Class WooCommerceSync
 	''' Requests pages 1, 2, 3 and so on of categories under the parent until a page comes back
 	''' empty. On any error it returns Nothing, and pages already collected are dropped.
 	''' </summary>
-	Public Shared Async Function GetProductsAsync(ByVal _wcObject As WCObject, ByVal _parentId As Integer) As Task(Of List(Of ProductCategory))
+	Public Shared Async Function GetCategoriesAsync(ByVal _wcObject As WCObject, ByVal _parentId As Integer) As Task(Of List(Of ProductCategory))
 		Try
 			Dim _allCategories As List(Of ProductCategory) = New List(Of ProductCategory)()
 			Dim _pageCategories As List(Of ProductCategory) = New List(Of ProductCategory)()

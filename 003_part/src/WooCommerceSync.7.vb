@@ -105,7 +105,7 @@ Partial Public NotInheritable Class WooCommerceSync
             ''https://github.com/wooapi/woocommerce.net/wiki/Retrieving-All-Records
             Dim _remoteCategories As New List(Of WooCommerceNET.WooCommerce.v3.ProductCategory)
             ' Categories are fetched 100 per page.
-            _remoteCategories = Await GetAllProductCategories(_wcObject, 100)
+            _remoteCategories = Await GetCategoriesAsync(_wcObject, 100)
 
             If _gridView IsNot Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(JudulTabGrosirProduk), _gridView, Nothing, String.Empty, False)
 
@@ -171,44 +171,6 @@ Partial Public NotInheritable Class WooCommerceSync
             Return False
         Finally
             SplashScreenManager.CloseForm(False)
-        End Try
-    End Function
-
-    ''' <summary>
-    ''' Reads variations one page at a time until a page comes back empty. For example, 45
-    ''' variations at 20 per page give pages of 20, 20 and 5. Page 4 is empty and ends the loop
-    ''' after 4 requests. Returns Nothing on error, not an empty list.
-    ''' </summary>
-    Private Shared Async Function GetVariationsAsync(ByVal _wcObject As WooCommerceNET.WooCommerce.v3.WCObject, ByVal _maxPages As Integer, ByVal _pageSize As Integer) As Task(Of List(Of WooCommerceNET.WooCommerce.v3.Variation))
-        Try
-
-            ' A positive page setting overrides the _pageSize argument.
-            If DataAccess.SettingsKey.GetValue(SolbetorGlobDeclPar.PoscSelretor_page, SolbetorGlobDeclPar.PoscId) > 0 Then
-                _pageSize = Convert.ToInt32(DataAccess.SettingsKey.GetValue(SolbetorGlobDeclPar.PoscSelretor_page, SolbetorGlobDeclPar.PoscId))
-            End If
-            Dim _allVariations As New List(Of WooCommerceNET.WooCommerce.v3.Variation)
-            Dim _pageVariations As New List(Of WooCommerceNET.WooCommerce.v3.Variation)
-            Dim _queryParams As New Dictionary(Of String, String) From {{"per_page", _pageSize}}
-            Dim _pageNumber As Integer = 1
-            Dim _lastPageEmpty As Boolean = False
-            ' The page key is added once and then overwritten through the indexer. Calling Add
-            ' again with the same key would throw.
-            _queryParams.Add(RemoteSync.ReqParams.page, _pageNumber.ToString)
-            Do While Not _lastPageEmpty
-                _pageVariations = Await _wcObject.Product.Variations.GetAll(182, _queryParams)
-                If _pageVariations.Count > 0 Then
-                    _allVariations.AddRange(_pageVariations)
-                    _pageNumber = _pageNumber + 1
-                    _queryParams(RemoteSync.ReqParams.page) = _pageNumber.ToString
-                Else
-                    _lastPageEmpty = True
-                End If
-            Loop
-
-            Return _allVariations
-        Catch _syncException As Exception
-            GridHelper.ShowTimedAlert("Mengambil variations: " & _syncException.Message.ToString, 10000)
-            Return Nothing
         End Try
     End Function
 End Class

@@ -26,7 +26,7 @@ Partial Public NotInheritable Class WooCommerceSync
         End Try
     End Function
 
-    Private Shared Async Function GetVariationsAsync(WcClient As WCObject, StartPage As Integer, DaysBack As Integer) As Task(Of List(Of Order))
+    Private Shared Async Function GetOrdersAsync(WcClient As WCObject, StartPage As Integer, DaysBack As Integer) As Task(Of List(Of Order))
         Try
             'Show Progress
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class WooCommerceSync
         End Try
     End Function
 
-    Private Shared Async Function SetGridSelectionAsync(Grid As GridView, SkipLookup As Boolean) As Task(Of Boolean)
+    Public Shared Async Function SetGridStateAsync(Grid As GridView, SkipLookup As Boolean) As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143788014), 10000)
