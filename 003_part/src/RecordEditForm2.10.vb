@@ -36,7 +36,7 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
 
             'provera magacina
-            If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144340721)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -192,8 +192,8 @@ Partial Public NotInheritable Class RecordEditForm2
                 If AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) = False Then
                     Dim iU As Integer = GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))
                     Dim [iS] As Decimal
-                    If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp(), String.Empty, False, False) = True Then
-                        [iS] = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) + iU.ToString + CallerVerifier.GetString2(-1142773413) & GetPrimaryLookUp().EditValue & CallerVerifier.GetString2(-1144100262))
+                    If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) = True Then
+                        [iS] = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) + iU.ToString + CallerVerifier.GetString2(-1142773413) & primaryLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                     Else
                         [iS] = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) + iU.ToString + CallerVerifier.GetString2(-1144100262))
                     End If

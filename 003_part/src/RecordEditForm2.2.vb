@@ -25,7 +25,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private _gridView As GridView
     Private _title2 As String = CallerVerifier.GetString2(-1144410311)
     Private _previousRecord As ProcessingState.ColumnLists = Nothing
-    Private _text3 As String = CallerVerifier.GetString2(-1144101327)
+    Private _text3Value As String = CallerVerifier.GetString2(-1144101327)
     Private _stringList4 As List(Of String) = New List(Of String)
     Private _changedValues As List(Of String) = New List(Of String)
     Private _pendingNotes As List(Of String) = New List(Of String)

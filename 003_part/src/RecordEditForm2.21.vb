@@ -57,40 +57,40 @@ Partial Public NotInheritable Class RecordEditForm2
                                     values.Add(GetRateEdit().EditValue)
                                     values.Add(GetNotesMemo2().EditValue)
                                     values.Add(GetSecondLookUp().EditValue)
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetSecondaryLookUp(), String.Empty, False, False), GetSecondaryLookUp().EditValue, String.Empty))
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetPrimaryLookUp(), String.Empty, False, False), GetPrimaryLookUp().EditValue, String.Empty))
-                                    values.Add(GetEntryText1().EditValue)
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(secondaryLookUp, String.Empty, False, False), secondaryLookUp.EditValue, String.Empty))
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False), primaryLookUp.EditValue, String.Empty))
+                                    values.Add(entryText1.EditValue)
 
                                     ' EntryText fields go in descending order, 23 down to 3. The
                                     ' memo follows, then EntryText2.
-                                    values.Add(GetEntryText23().EditValue)
-                                    values.Add(GetEntryText22().EditValue)
-                                    values.Add(GetEntryText21().EditValue)
-                                    values.Add(GetEntryText20().EditValue)
-                                    values.Add(GetEntryText19().EditValue)
-                                    values.Add(GetEntryText18().EditValue)
-                                    values.Add(GetEntryText17().EditValue)
-                                    values.Add(GetEntryText16().EditValue)
-                                    values.Add(GetEntryText15().EditValue)
-                                    values.Add(GetEntryText14().EditValue)
-                                    values.Add(GetEntryText13().EditValue)
-                                    values.Add(GetEntryText12().EditValue)
-                                    values.Add(GetEntryText11().EditValue)
-                                    values.Add(GetEntryText10().EditValue)
-                                    values.Add(GetEntryText9().EditValue)
-                                    values.Add(GetEntryText8().EditValue)
-                                    values.Add(GetEntryText7().EditValue)
-                                    values.Add(GetEntryText6().EditValue)
-                                    values.Add(GetEntryText5().EditValue)
-                                    values.Add(GetEntryText4().EditValue)
-                                    values.Add(GetEntryText3().EditValue)
-                                    values.Add(GetNotesMemo().EditValue)
-                                    values.Add(GetEntryText2().EditValue)
+                                    values.Add(entryText23.EditValue)
+                                    values.Add(entryText22.EditValue)
+                                    values.Add(entryText21.EditValue)
+                                    values.Add(entryText20.EditValue)
+                                    values.Add(entryText19.EditValue)
+                                    values.Add(entryText18.EditValue)
+                                    values.Add(entryText17.EditValue)
+                                    values.Add(entryText16.EditValue)
+                                    values.Add(entryText15.EditValue)
+                                    values.Add(entryText14.EditValue)
+                                    values.Add(entryText13.EditValue)
+                                    values.Add(entryText12.EditValue)
+                                    values.Add(entryText11.EditValue)
+                                    values.Add(entryText10.EditValue)
+                                    values.Add(entryText9.EditValue)
+                                    values.Add(entryText8.EditValue)
+                                    values.Add(entryText7.EditValue)
+                                    values.Add(entryText6.EditValue)
+                                    values.Add(entryText5.EditValue)
+                                    values.Add(entryText4.EditValue)
+                                    values.Add(entryText3.EditValue)
+                                    values.Add(notesMemo.EditValue)
+                                    values.Add(entryText2.EditValue)
                                     ' The date is taken as its display Text, not EditValue, so it
                                     ' follows the editor's display format.
-                                    values.Add(GetDateField().Text)
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetQuaternaryLookUp(), String.Empty, False, False), GetQuaternaryLookUp().EditValue, String.Empty))
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetTertiaryLookUp(), String.Empty, False, False), GetTertiaryLookUp().EditValue, String.Empty))
+                                    values.Add(dateField.Text)
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(quaternaryLookUp, String.Empty, False, False), quaternaryLookUp.EditValue, String.Empty))
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(tertiaryLookUp, String.Empty, False, False), tertiaryLookUp.EditValue, String.Empty))
                                     values.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUpSelector(), String.Empty, False, False), GetLookUpSelector().EditValue, String.Empty))
 
                                     Dim rowIds As New List(Of String)
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class RecordEditForm2
             If GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("BelgeTakip")) Is DBNull.Value Then
                 FormLauncher.OpenRepositoryLookUp(Me, _searchLookUpItem, Nothing)
             Else
-                FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("BelgeTakip"))), GetGridControl(), String.Empty, Nothing, False, Nothing, GetSecondaryGridView(), _searchLookUpItem, Nothing)
+                FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("BelgeTakip"))), _gridControl, String.Empty, Nothing, False, Nothing, GetSecondaryGridView(), _searchLookUpItem, Nothing)
             End If
         Catch ex As Exception
             ' Shows the error for 10000 ms, which is 10 seconds.
@@ -343,7 +343,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 Dim column As GridColumn = GetSecondaryGridView().Columns.ColumnByFieldName("cb")
                 ' BeginUpdate holds repainting until EndUpdate in Finally, so the grid redraws
                 ' once rather than once per row.
-                GetGridControl().BeginUpdate()
+                _gridControl.BeginUpdate()
                 For i As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
                     ' _flag11 is raised before each cell write and is not reset here.
                     _flag11 = True
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
         Catch
         Finally
-            GetGridControl().EndUpdate()
+            _gridControl.EndUpdate()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub

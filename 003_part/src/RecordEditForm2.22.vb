@@ -170,7 +170,7 @@ Partial Public Class RecordEditForm2
 
                 For Each drx As DataRow In dtt.Rows
                     drc = drx
-                    CallByName(GetGridControl().DataSource, CallerVerifier.GetString2(-1142765317), CallType.Method, drc)
+                    CallByName(_gridControl.DataSource, CallerVerifier.GetString2(-1142765317), CallType.Method, drc)
                 Next
 
                 _hasChanges = True

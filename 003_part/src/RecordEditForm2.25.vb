@@ -83,7 +83,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' Leaves only the imported row selected and moves focus to the grid.
                         GetSecondaryGridView().ClearSelection()
                         GetSecondaryGridView().SelectRow(GetSecondaryGridView().FocusedRowHandle)
-                        GetGridControl().Select()
+                        _gridControl.Select()
 
                     End If
                 Catch ex As Exception

@@ -55,6 +55,5 @@ Partial Public NotInheritable Class RecordEditForm2
     Friend WithEvents menuItem23 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents separator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents menuItem24 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents primaryMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -33,10 +33,10 @@ Partial Public NotInheritable Class RecordEditForm2
                 Dim joinText As String = CallerVerifier.GetString2(-1142754513)
                 Dim orderText As String = CallerVerifier.GetString2(-1142749975)
                 Dim filterText As String = String.Empty
-                If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp(), String.Empty, False, False) Then
-                    joinText = CallerVerifier.GetString2(-1142754264) + GetPrimaryLookUp().Text + CallerVerifier.GetString2(-1144186110)
+                If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) Then
+                    joinText = CallerVerifier.GetString2(-1142754264) + primaryLookUp.Text + CallerVerifier.GetString2(-1144186110)
                     orderText = CallerVerifier.GetString2(-1142750173)
-                    filterText = CallerVerifier.GetString2(-1142754017) & GetPrimaryLookUp().EditValue & CallerVerifier.GetString2(-1144219520)
+                    filterText = CallerVerifier.GetString2(-1142754017) & primaryLookUp.EditValue & CallerVerifier.GetString2(-1144219520)
                 End If
                 _searchLookUpItem.Tag = CallerVerifier.GetString2(-1142409018) &
                           IIf(FormLauncher.CodeChars(2) = CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1143286069) & IIf(DatabaseHelper.ServerMode = 1, CallerVerifier.GetString2(-1144249874), CallerVerifier.GetString2(-1144247675)) & CallerVerifier.GetString2(-1143286053), String.Empty) &
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 GridHelper.BindSearchLookUpFromQuery(_searchLookUpItem, _searchLookUpItem.View, _searchLookUpItem.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
 
-                GetGridControl().RepositoryItems.Add(_searchLookUpItem)
+                _gridControl.RepositoryItems.Add(_searchLookUpItem)
                 GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)).ColumnEdit = _searchLookUpItem
 
                 _searchLookUpItem.View.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397)))
@@ -96,19 +96,19 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 GridHelper.BindRepositoryLookUpFromFile(_categoryLookupEditor, _categoryLookupEditor.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246483), String.Empty, False, 14)
 
-                GetGridControl().RepositoryItems.Add(_categoryLookupEditor)
+                _gridControl.RepositoryItems.Add(_categoryLookupEditor)
                 GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _categoryLookupEditor
                 _textItemPrimary = GridHelper.CreatePrecisionTextEdit(FormLauncher.UnitPrecision, FormLauncher.UnitPrecision)
-                GetGridControl().RepositoryItems.Add(_textItemPrimary)
+                _gridControl.RepositoryItems.Add(_textItemPrimary)
 
                 _textItemSecondary = GridHelper.CreatePrecisionTextEdit(FormLauncher.QuantityPrecision, FormLauncher.QuantityPrecision)
-                GetGridControl().RepositoryItems.Add(_textItemSecondary)
+                _gridControl.RepositoryItems.Add(_textItemSecondary)
 
                 _textItemAmount = GridHelper.CreatePrecisionTextEdit(FormLauncher.ColorSchemeIndex, FormLauncher.ColorSchemeIndex)
-                GetGridControl().RepositoryItems.Add(_textItemAmount)
+                _gridControl.RepositoryItems.Add(_textItemAmount)
 
                 _textItemFlag = GridHelper.CreatePrecisionTextEdit(2, 2)
-                GetGridControl().RepositoryItems.Add(_textItemFlag)
+                _gridControl.RepositoryItems.Add(_textItemFlag)
                 GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)).ColumnEdit = _textItemFlag
                 GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144122903)).ColumnEdit = _textItemAmount
                 GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).ColumnEdit = _textItemFlag
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 If FormLauncher.IsPosted Then
 
-                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    _gridControl.RepositoryItems.Add(_amountCalcEditor)
                     GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _amountCalcEditor
 
                 Else
@@ -131,10 +131,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 If FormLauncher.IsApproved Then
 
-                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    _gridControl.RepositoryItems.Add(_amountCalcEditor)
                     GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _amountCalcEditor
 
-                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    _gridControl.RepositoryItems.Add(_amountCalcEditor)
                     GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _amountCalcEditor
 
                 Else
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 If FormLauncher.IsCancelled Then
 
-                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    _gridControl.RepositoryItems.Add(_amountCalcEditor)
                     GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _amountCalcEditor
 
                 Else
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 If FormLauncher.IsPrinted Then
 
-                    GetGridControl().RepositoryItems.Add(_amountCalcEditor)
+                    _gridControl.RepositoryItems.Add(_amountCalcEditor)
                     GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _amountCalcEditor
 
                 Else
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
             GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
 
-            GridHelper.FixColumns(GetGridControl(), GetSecondaryGridView(), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480086), String.Empty))
+            GridHelper.FixColumns(_gridControl, GetSecondaryGridView(), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480086), String.Empty))
 
         Catch ex As Exception
 

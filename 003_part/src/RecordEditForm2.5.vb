@@ -130,14 +130,14 @@ Partial Public NotInheritable Class RecordEditForm2
                         _publicFlag1 = reader(CallerVerifier.GetString2(-1142748735))
                         _number5 = reader(CallerVerifier.GetString2(-1142748759))
                         GetExtraFieldEdit().Visible = reader(CallerVerifier.GetString2(-1142748745))
-                        GetQuinaryLabel().Text = reader(CallerVerifier.GetString2(-1143667916))
-                        GetQuaternaryLabel().Text = reader(CallerVerifier.GetString2(-1143667938))
+                        quinaryLabel.Text = reader(CallerVerifier.GetString2(-1143667916))
+                        quaternaryLabel.Text = reader(CallerVerifier.GetString2(-1143667938))
                         ' The quaternary lookup is hidden when the quinary label is empty. The
                         ' tertiary lookup is hidden only when both labels are empty.
-                        If GetQuinaryLabel().Text.Length = 0 Then
-                            GetQuaternaryLookUp().Visible = False
-                            If GetQuaternaryLabel().Text.Length = 0 Then
-                                GetTertiaryLookUp().Visible = False
+                        If quinaryLabel.Text.Length = 0 Then
+                            quaternaryLookUp.Visible = False
+                            If quaternaryLabel.Text.Length = 0 Then
+                                tertiaryLookUp.Visible = False
                             End If
                         End If
                         DataAccess.ControlTypeName = reader(CallerVerifier.GetString2(-1142748822))
@@ -162,12 +162,12 @@ Partial Public NotInheritable Class RecordEditForm2
                         _publicFlag1 = reader(CallerVerifier.GetString2(-1142748735))
                         _number5 = reader(CallerVerifier.GetString2(-1142748759))
                         GetExtraFieldEdit().Visible = reader(CallerVerifier.GetString2(-1142748745))
-                        GetQuinaryLabel().Text = reader(CallerVerifier.GetString2(-1143667916))
-                        GetQuaternaryLabel().Text = reader(CallerVerifier.GetString2(-1143667938))
-                        If GetQuinaryLabel().Text.Length = 0 Then
-                            GetQuaternaryLookUp().Visible = False
-                            If GetQuaternaryLabel().Text.Length = 0 Then
-                                GetTertiaryLookUp().Visible = False
+                        quinaryLabel.Text = reader(CallerVerifier.GetString2(-1143667916))
+                        quaternaryLabel.Text = reader(CallerVerifier.GetString2(-1143667938))
+                        If quinaryLabel.Text.Length = 0 Then
+                            quaternaryLookUp.Visible = False
+                            If quaternaryLabel.Text.Length = 0 Then
+                                tertiaryLookUp.Visible = False
                             End If
                         End If
                         DataAccess.ControlTypeName = reader(CallerVerifier.GetString2(-1142748822))
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class RecordEditForm2
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Translation, cursor reset and focus run even when loading fails.
-            TranslationModule.TranslateForm(Me, GetBarManager(), Nothing)
+            TranslationModule.TranslateForm(Me, _barManager, Nothing)
             Cursor = Cursors.Arrow
             GetFirstLookUp().Select()
         End Try
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 _amount7 = GetSixthTextEdit().EditValue
                 RefreshGroupSelection(GetSecondaryGridView().FocusedRowHandle)
             Else
-                GetGridControl().DataSource = Nothing
+                _gridControl.DataSource = Nothing
                 TableLoader.DetailTable.Rows.Clear()
             End If
         Catch ex As Exception

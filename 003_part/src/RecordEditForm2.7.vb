@@ -97,7 +97,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' Each row is passed to the grid's data source through a method call resolved by name
             ' at run time.
             For Each row As DataRow In tab.Rows
-                CallByName(GetGridControl().DataSource, CallerVerifier.GetString2(-1142765317), CallType.Method, row)
+                CallByName(_gridControl.DataSource, CallerVerifier.GetString2(-1142765317), CallType.Method, row)
             Next
 
             _hasChanges = True
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub RecalculateAll()
         Try
-            GetGridControl().BeginUpdate()
+            _gridControl.BeginUpdate()
 
             For i = 0 To GetSecondaryGridView().DataRowCount - 1
                 ' Each row is focused in turn, so the last data row is left focused when the loop
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Catch
         Finally
             ' EndUpdate runs in Finally so the grid resumes redrawing even if a row throws.
-            GetGridControl().EndUpdate()
+            _gridControl.EndUpdate()
         End Try
     End Sub
 
@@ -203,21 +203,21 @@ Partial Public NotInheritable Class RecordEditForm2
 
             GridHelper.BindLookUpFromFile(GetLookUpSelector(), CStr(GetLookUpSelector().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
 
-            GetSecondaryLookUp().Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
+            secondaryLookUp.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
 
-            GridHelper.BindLookUpFromFile(GetSecondaryLookUp(), CStr(GetSecondaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(secondaryLookUp, CStr(secondaryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
 
-            GetPrimaryLookUp().Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
+            primaryLookUp.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
 
-            GridHelper.BindLookUpFromFile(GetPrimaryLookUp(), CStr(GetPrimaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(primaryLookUp, CStr(primaryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
 
-            GetQuaternaryLookUp().Tag = CallerVerifier.GetString2(-1142746241) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895705), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+            quaternaryLookUp.Tag = CallerVerifier.GetString2(-1142746241) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895705), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
 
-            GridHelper.BindLookUpFromFile(GetQuaternaryLookUp(), CStr(GetQuaternaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(quaternaryLookUp, CStr(quaternaryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
 
-            GetTertiaryLookUp().Tag = CallerVerifier.GetString2(-1142745880) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895385), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+            tertiaryLookUp.Tag = CallerVerifier.GetString2(-1142745880) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895385), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
 
-            GridHelper.BindLookUpFromFile(GetTertiaryLookUp(), CStr(GetTertiaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(tertiaryLookUp, CStr(tertiaryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
 
             ConfigureLookupGrids()
         Catch

@@ -194,6 +194,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Friend WithEvents _calc1 As DevExpress.XtraEditors.CalcEdit
     Friend WithEvents _text54 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents primaryMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
     ''' Form-level Dim fields are Private and start at their type defaults: Nothing for objects and
