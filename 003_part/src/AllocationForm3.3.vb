@@ -15,28 +15,28 @@ Partial Public NotInheritable Class AllocationForm3
         ' Any failure, for example a missing column, leaves the remaining formatting steps undone
         ' with no message.
         Try
-            GetGroup43().Text = CallerVerifier.GetString2(-1142797190) & TitleSuffix
+            Group43.Text = CallerVerifier.GetString2(-1142797190) & TitleSuffix
             ' The query is built by concatenation. Only the integer DocumentType and LinkId are
             ' inserted, so no quoting is needed.
             DataAccess.BaseUrl = CallerVerifier.GetString2(-1142797277) & DocumentType.ToString & " and a.BaglantiId=" & LinkId.ToString & CallerVerifier.GetString2(-1142728005)
-            GetGrid44().DataSource = DataAccess2.FillDataTable(DataAccess.BaseUrl, CallerVerifier.GetString2(-1144099859))
+            Grid44.DataSource = DataAccess2.FillDataTable(DataAccess.BaseUrl, CallerVerifier.GetString2(-1144099859))
             ' Column "2074" holds the record id. It is hidden but still read by the open-row
             ' handlers.
-            GetGridView45().Columns("2074").Visible = False
-            GridHelper.FormatAlternateNumericColumn(GetGridView45(), CallerVerifier.GetString2(-1144234618))
-            GridHelper.FormatNumericColumnRight(GetGridView45(), CallerVerifier.GetString2(-1144795576))
-            GridHelper.FormatNumericColumnRight(GetGridView45(), CallerVerifier.GetString2(-1142462952))
-            GridHelper.FormatNumericColumnRight(GetGridView45(), CallerVerifier.GetString2(-1143361819))
+            GridView45.Columns("2074").Visible = False
+            GridHelper.FormatAlternateNumericColumn(GridView45, CallerVerifier.GetString2(-1144234618))
+            GridHelper.FormatNumericColumnRight(GridView45, CallerVerifier.GetString2(-1144795576))
+            GridHelper.FormatNumericColumnRight(GridView45, CallerVerifier.GetString2(-1142462952))
+            GridHelper.FormatNumericColumnRight(GridView45, CallerVerifier.GetString2(-1143361819))
             ' With ColumnAutoWidth on, the widths below act as relative proportions rather than
             ' fixed pixels.
-            GetGridView45().OptionsView.ColumnAutoWidth = True
-            GetGridView45().Columns("2387").Width = 190
-            GetGridView45().Columns("2052").Width = 65
-            GetGridView45().Columns(CallerVerifier.GetString2(-1144234618)).Width = 60
-            GetGridView45().Columns(CallerVerifier.GetString2(-1144795576)).Width = 70
-            GetGridView45().Columns(CallerVerifier.GetString2(-1142462952)).Width = 70
-            GetGridView45().Columns("agjt").Width = 50
-            GetGridView45().Columns(CallerVerifier.GetString2(-1143361819)).Width = 52
+            GridView45.OptionsView.ColumnAutoWidth = True
+            GridView45.Columns("2387").Width = 190
+            GridView45.Columns("2052").Width = 65
+            GridView45.Columns(CallerVerifier.GetString2(-1144234618)).Width = 60
+            GridView45.Columns(CallerVerifier.GetString2(-1144795576)).Width = 70
+            GridView45.Columns(CallerVerifier.GetString2(-1142462952)).Width = 70
+            GridView45.Columns("agjt").Width = 50
+            GridView45.Columns(CallerVerifier.GetString2(-1143361819)).Width = 52
         Catch ex As Exception
 
         End Try
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class AllocationForm3
                     ' TextBox21 holds the target's total and SpinBox25 the amount. Example: total
                     ' 1000, rate 10, new amount 120; a row with 250 gives 250*120 / (1000/10) =
                     ' 300, before the division by the row's value column.
-                    newValue = Math.Round(Math.Round(ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(GetSpinBox25().EditValue, 8), FormLauncher.RoundingDigits) / (GetTextBox21().EditValue / GetRateEdit().EditValue), FormLauncher.RoundingDigits)
+                    newValue = Math.Round(Math.Round(ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(SpinBox25.EditValue, 8), FormLauncher.RoundingDigits) / (TextBox21.EditValue / GetRateEdit().EditValue), FormLauncher.RoundingDigits)
                     newValue = Math.Round(newValue / ServiceRegistry.GetSlot08().GetItemGridView().GetRowCellValue(rowIndex, valueColumn), FormLauncher.RoundingDigits)
                     ServiceRegistry.GetSlot08().GetItemGridView().SetRowCellValue(rowIndex, resultColumn, newValue)
                     ServiceRegistry.GetSlot08().RecalculateRow(rowIndex)
@@ -136,11 +136,11 @@ Partial Public NotInheritable Class AllocationForm3
     ''' </summary>
     Public Sub LoadEditors()
         Try
-            GetTextBox21().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            GetTextBox23().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            GetTextBox15().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            GetTextBox19().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            GetTextBox17().EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox21.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox23.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox15.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox19.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox17.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().GetItemGridView(), CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
             ' Set before assigning so the rate change event is swallowed. It is cleared after, in
             ' case the value did not change and no event fired, so the next user edit is not lost.
             IgnoreEditChange = True
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class AllocationForm3
             ' The amount is the total divided by the current rate, which is the inverse of the
             ' scaling that RedistributeRows undoes. A zero rate makes this throw, and the Catch
             ' leaves the amount box unchanged.
-            GetSpinBox25().EditValue = Math.Round(GetTextBox21().EditValue / GetRateEdit().EditValue, FormLauncher.RoundingDigits)
+            SpinBox25.EditValue = Math.Round(TextBox21.EditValue / GetRateEdit().EditValue, FormLauncher.RoundingDigits)
             IgnoreAmountChange = False
         Catch
         End Try
@@ -215,11 +215,11 @@ Partial Public NotInheritable Class AllocationForm3
     ''' </summary>
     Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
         Try
-            If e.Page Is GetTabPage12() Then
+            If e.Page Is TabPage12 Then
                 RefreshDetails()
-            ElseIf e.Page Is GetTabPage02() Then
+            ElseIf e.Page Is TabPage02 Then
                 LoadEntry()
-            ElseIf e.Page Is GetTabPage57() Then
+            ElseIf e.Page Is TabPage57 Then
                 OnRefreshClick(Nothing, Nothing)
             End If
         Catch
@@ -228,27 +228,27 @@ Partial Public NotInheritable Class AllocationForm3
     End Sub
 
     Private Sub OpenSecondGridRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetGridView39().GetRowCellValue(GetGridView39().FocusedRowHandle, GetGridView39().Columns("2074")) Is DBNull.Value Then Exit Sub
-        FormLauncher.OpenGridDetail(Me, GetGridView39().GetRowCellValue(GetGridView39().FocusedRowHandle, GetGridView39().Columns("2074")), Nothing, String.Empty, Nothing, False, GetGridView39(), False, False, True)
+        If GridView39.GetRowCellValue(GridView39.FocusedRowHandle, GridView39.Columns("2074")) Is DBNull.Value Then Exit Sub
+        FormLauncher.OpenGridDetail(Me, GridView39.GetRowCellValue(GridView39.FocusedRowHandle, GridView39.Columns("2074")), Nothing, String.Empty, Nothing, False, GridView39, False, False, True)
     End Sub
     Private Sub OnSecondGridRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         OpenSecondGridRow(Nothing, Nothing)
     End Sub
     Private Sub OpenFirstGridRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetGridView45().GetRowCellValue(GetGridView45().FocusedRowHandle, GetGridView45().Columns("2074")) Is DBNull.Value Then Exit Sub
-        FormLauncher.OpenGridDetail(Me, GetGridView45().GetRowCellValue(GetGridView45().FocusedRowHandle, GetGridView45().Columns("2074")), Nothing, String.Empty, Nothing, False, GetGridView39(), False, False, True)
+        If GridView45.GetRowCellValue(GridView45.FocusedRowHandle, GridView45.Columns("2074")) Is DBNull.Value Then Exit Sub
+        FormLauncher.OpenGridDetail(Me, GridView45.GetRowCellValue(GridView45.FocusedRowHandle, GridView45.Columns("2074")), Nothing, String.Empty, Nothing, False, GridView39, False, False, True)
     End Sub
     Private Sub OnFirstGridRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         OpenFirstGridRow(Nothing, Nothing)
     End Sub
     Private Sub OnOpenRowDetail(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim row As DataRow = GetGridView48().GetDataRow(GetGridView48().FocusedRowHandle)
+            Dim row As DataRow = GridView48.GetDataRow(GridView48.FocusedRowHandle)
             ' Rows of kind 4 open the export dialog and all other kinds open the detail view.
             If row("agkb") = 4 Then
-                FormLauncher.ShowGridExportDialog(Me, row("agjn"), GetGrid47(), String.Empty, Nothing, False, Nothing, GetGridView48())
+                FormLauncher.ShowGridExportDialog(Me, row("agjn"), Grid47, String.Empty, Nothing, False, Nothing, GridView48)
             Else
-                FormLauncher.OpenGridDetail(Me, row("agjn"), GetGrid47(), String.Empty, Nothing, False, GetGridView48(), False, False, True)
+                FormLauncher.OpenGridDetail(Me, row("agjn"), Grid47, String.Empty, Nothing, False, GridView48, False, False, True)
             End If
         Catch
         End Try
@@ -267,10 +267,10 @@ Partial Public NotInheritable Class AllocationForm3
 
     End Sub
     Private Sub OnGridRowFocused(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ComputeRowValues(GetGridView39())
+        ComputeRowValues(GridView39)
     End Sub
     Private Sub OnFirstGridRowFocused(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ComputeRowValues(GetGridView45())
+        ComputeRowValues(GridView45)
     End Sub
     ''' <summary>
     ''' Copies the focused row's amount and the "agjt" factor of the given grid into the focused

@@ -78,7 +78,7 @@ Partial Public NotInheritable Class AllocationForm3
                     dt.Rows.Add(dr)
                 End If
             Next
-            GetGrid71().DataSource = dt
+            Grid71.DataSource = dt
 
 
             ' Captions and formats are set after binding because the grid columns come from the
@@ -96,12 +96,12 @@ Partial Public NotInheritable Class AllocationForm3
             GridHelper.FormatNumericColumnDecimals(GetGridView72(), CallerVerifier.GetString2(-1144236728), 2)
             GetGridView72().OptionsView.ColumnAutoWidth = True
 
-            GetTextBox63().EditValue = fakt
+            TextBox63.EditValue = fakt
             GetCostTextBox().EditValue = savik
-            GetTextBox67().EditValue = fakt - savik
+            TextBox67.EditValue = fakt - savik
             ' FormatPercent multiplies by 100: difference 20 over cost 100 shows "20.0%", one
             ' decimal against the rows' two.
-            GetTextBox69().EditValue = FormatPercent(GetTextBox67().EditValue / savik, 1)
+            TextBox69.EditValue = FormatPercent(TextBox67.EditValue / savik, 1)
 
         Catch ex As Exception
             ' Any failure stops the load and shows the message for 10 seconds; the grid keeps its

@@ -118,7 +118,7 @@ Partial Public NotInheritable Class BandLayoutReport
         Me.SetFooterCell13(New DevExpress.XtraReports.UI.XRTableCell())
         Me.SetFooterCell14(New DevExpress.XtraReports.UI.XRTableCell())
         Me.SetDetailCell5(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetGroupFooter(New DevExpress.XtraReports.UI.GroupFooterBand())
+        Me.GroupFooter = New DevExpress.XtraReports.UI.GroupFooterBand()
         Me.SetExtraLabel2(New DevExpress.XtraReports.UI.XRLabel())
         Me.SetExtraLabel1(New DevExpress.XtraReports.UI.XRLabel())
         Me.SetFooterTitleLabel(New DevExpress.XtraReports.UI.XRLabel())
@@ -896,7 +896,7 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'DetailReportTwo
         '
-        Me.DetailReportTwo().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.DetailTwo(), Me.GroupHeaderThree(), Me.GetGroupFooter()})
+        Me.DetailReportTwo().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.DetailTwo(), Me.GroupHeaderThree(), Me.GroupFooter})
         ' This data member is resolved under the enclosing detail report's data member, not at the
         ' report's top level.
         Me.DetailReportTwo().DataMember = "ckn_Customer"
@@ -1252,10 +1252,10 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'GetGroupFooter
         '
-        Me.GetGroupFooter().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.GetExtraLabel2(), Me.GetExtraLabel1(), Me.GetFooterTitleLabel(), Me.GetFooterValueLabel(), Me.GetSummaryLine(), Me.GetFooterBottomLine()})
-        Me.GetGroupFooter().Dpi = 254.0!
-        Me.GetGroupFooter().HeightF = 164.0417!
-        Me.GetGroupFooter().Name = "GroupFooter4"
+        Me.GroupFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.GetExtraLabel2(), Me.GetExtraLabel1(), Me.GetFooterTitleLabel(), Me.GetFooterValueLabel(), Me.GetSummaryLine(), Me.GetFooterBottomLine()})
+        Me.GroupFooter.Dpi = 254.0!
+        Me.GroupFooter.HeightF = 164.0417!
+        Me.GroupFooter.Name = "GroupFooter4"
         '
         'GetExtraLabel2
         '

@@ -19,184 +19,184 @@ Partial Public NotInheritable Class BandedReport2
         Dim XrSummary14 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         Dim XrSummary15 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BandedReport2))
-        SetDetailBand1(New DevExpress.XtraReports.UI.DetailBand())
-        SetXRLabel63(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel60(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel59(New DevExpress.XtraReports.UI.XRLabel())
+        DetailBand1 = New DevExpress.XtraReports.UI.DetailBand()
+        XRLabel63 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel60 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel59 = New DevExpress.XtraReports.UI.XRLabel()
         SetXRLabel61(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel41(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel42(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel43(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel44(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel45(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel46(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel47(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel48(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel49(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel50(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel51(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel52(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel53(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel54(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel55(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel56(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel57(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLine58(New DevExpress.XtraReports.UI.XRLine())
-        SetTopMarginBand2(New DevExpress.XtraReports.UI.TopMarginBand())
-        SetBottomMarginBand3(New DevExpress.XtraReports.UI.BottomMarginBand())
-        SetReportHeaderBand4(New DevExpress.XtraReports.UI.ReportHeaderBand())
-        SetReportFooterBand5(New DevExpress.XtraReports.UI.ReportFooterBand())
-        SetDetailReportBand6(New DevExpress.XtraReports.UI.DetailReportBand())
-        SetDetailBand7(New DevExpress.XtraReports.UI.DetailBand())
-        SetXRTable8(New DevExpress.XtraReports.UI.XRTable())
-        SetXRTableRow9(New DevExpress.XtraReports.UI.XRTableRow())
-        SetXRTableCell10(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell11(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell12(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell13(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell14(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell15(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell16(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTable18(New DevExpress.XtraReports.UI.XRTable())
-        SetXRTableRow19(New DevExpress.XtraReports.UI.XRTableRow())
-        SetXRTableCell20(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell21(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell22(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell23(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell24(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell25(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell26(New DevExpress.XtraReports.UI.XRTableCell())
-        SetGroupHeaderBand17(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        SetXRLabel35(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRPanel72(New DevExpress.XtraReports.UI.XRPanel())
-        SetXRLabel70(New DevExpress.XtraReports.UI.XRLabel())
-        SetParameter68(New DevExpress.XtraReports.Parameters.Parameter())
-        SetXRLabel69(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel67(New DevExpress.XtraReports.UI.XRLabel())
-        SetParameter71(New DevExpress.XtraReports.Parameters.Parameter())
-        SetXRLabel66(New DevExpress.XtraReports.UI.XRLabel())
-        SetGroupFooterBand27(New DevExpress.XtraReports.UI.GroupFooterBand())
-        SetXRLabel33(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel34(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel31(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLine32(New DevExpress.XtraReports.UI.XRLine())
-        SetXRLabel30(New DevExpress.XtraReports.UI.XRLabel())
-        SetSecondaryDetailReport(New DevExpress.XtraReports.UI.DetailReportBand())
-        SetDetailBand(New DevExpress.XtraReports.UI.DetailBand())
-        SetHeaderTable(New DevExpress.XtraReports.UI.XRTable())
-        SetHeaderTableRow(New DevExpress.XtraReports.UI.XRTableRow())
-        SetItemCellOne(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellTwo(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellThree(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellFour(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellFive(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellSix(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellSeven(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellEight(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellNine(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemCellTen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetGroupHeaderBand(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        SetItemTable(New DevExpress.XtraReports.UI.XRTable())
-        SetItemTableRow(New DevExpress.XtraReports.UI.XRTableRow())
-        SetItemRowCellOne(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellTwo(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellThree(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellFour(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellFive(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellSix(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellSeven(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellEight(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellNine(New DevExpress.XtraReports.UI.XRTableCell())
-        SetItemRowCellTen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetNestedDetailReport(New DevExpress.XtraReports.UI.DetailReportBand())
-        SetNestedDetailBand(New DevExpress.XtraReports.UI.DetailBand())
-        SetXRTable73(New DevExpress.XtraReports.UI.XRTable())
-        SetXRTableRow74(New DevExpress.XtraReports.UI.XRTableRow())
-        SetXRTableCell75(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell76(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell77(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellFive(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellFour(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellOne(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellThree(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellSix(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellSeven(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellEight(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellNine(New DevExpress.XtraReports.UI.XRTableCell())
+        XRLabel41 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel42 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel43 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel44 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel45 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel46 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel47 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel48 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel49 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel50 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel51 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel52 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel53 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel54 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel55 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel56 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel57 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLine58 = New DevExpress.XtraReports.UI.XRLine()
+        TopMarginBand2 = New DevExpress.XtraReports.UI.TopMarginBand()
+        BottomMarginBand3 = New DevExpress.XtraReports.UI.BottomMarginBand()
+        ReportHeaderBand4 = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        ReportFooterBand5 = New DevExpress.XtraReports.UI.ReportFooterBand()
+        DetailReportBand6 = New DevExpress.XtraReports.UI.DetailReportBand()
+        DetailBand7 = New DevExpress.XtraReports.UI.DetailBand()
+        XRTable8 = New DevExpress.XtraReports.UI.XRTable()
+        XRTableRow9 = New DevExpress.XtraReports.UI.XRTableRow()
+        XRTableCell10 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell11 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell12 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell13 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell14 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell15 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell16 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTable18 = New DevExpress.XtraReports.UI.XRTable()
+        XRTableRow19 = New DevExpress.XtraReports.UI.XRTableRow()
+        XRTableCell20 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell21 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell22 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell23 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell24 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell25 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell26 = New DevExpress.XtraReports.UI.XRTableCell()
+        GroupHeaderBand17 = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        XRLabel35 = New DevExpress.XtraReports.UI.XRLabel()
+        XRPanel72 = New DevExpress.XtraReports.UI.XRPanel()
+        XRLabel70 = New DevExpress.XtraReports.UI.XRLabel()
+        Parameter68 = New DevExpress.XtraReports.Parameters.Parameter()
+        XRLabel69 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel67 = New DevExpress.XtraReports.UI.XRLabel()
+        Parameter71 = New DevExpress.XtraReports.Parameters.Parameter()
+        XRLabel66 = New DevExpress.XtraReports.UI.XRLabel()
+        GroupFooterBand27 = New DevExpress.XtraReports.UI.GroupFooterBand()
+        XRLabel33 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel34 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel31 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLine32 = New DevExpress.XtraReports.UI.XRLine()
+        XRLabel30 = New DevExpress.XtraReports.UI.XRLabel()
+        SecondaryDetailReport = New DevExpress.XtraReports.UI.DetailReportBand()
+        DetailBand = New DevExpress.XtraReports.UI.DetailBand()
+        HeaderTable = New DevExpress.XtraReports.UI.XRTable()
+        HeaderTableRow = New DevExpress.XtraReports.UI.XRTableRow()
+        ItemCellOne = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellTwo = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellThree = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellFour = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellFive = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellSix = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellSeven = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellEight = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellNine = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemCellTen = New DevExpress.XtraReports.UI.XRTableCell()
+        GroupHeaderBand = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        ItemTable = New DevExpress.XtraReports.UI.XRTable()
+        ItemTableRow = New DevExpress.XtraReports.UI.XRTableRow()
+        ItemRowCellOne = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellTwo = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellThree = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellFour = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellFive = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellSix = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellSeven = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellEight = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellNine = New DevExpress.XtraReports.UI.XRTableCell()
+        ItemRowCellTen = New DevExpress.XtraReports.UI.XRTableCell()
+        NestedDetailReport = New DevExpress.XtraReports.UI.DetailReportBand()
+        NestedDetailBand = New DevExpress.XtraReports.UI.DetailBand()
+        XRTable73 = New DevExpress.XtraReports.UI.XRTable()
+        XRTableRow74 = New DevExpress.XtraReports.UI.XRTableRow()
+        XRTableCell75 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell76 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell77 = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellFive = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellFour = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellOne = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellThree = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellSix = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellSeven = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellEight = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellNine = New DevExpress.XtraReports.UI.XRTableCell()
         SetHeaderRowCellFifteen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetNestedGroupHeader(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        SetHeaderTopRule(New DevExpress.XtraReports.UI.XRLine())
-        SetXRTable80(New DevExpress.XtraReports.UI.XRTable())
-        SetXRTableRow81(New DevExpress.XtraReports.UI.XRTableRow())
-        SetXRTableCell82(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell83(New DevExpress.XtraReports.UI.XRTableCell())
-        SetXRTableCell84(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellTen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderTitleCell(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellTwo(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellThirteen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellEleven(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellTwelve(New DevExpress.XtraReports.UI.XRTableCell())
+        NestedGroupHeader = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        HeaderTopRule = New DevExpress.XtraReports.UI.XRLine()
+        XRTable80 = New DevExpress.XtraReports.UI.XRTable()
+        XRTableRow81 = New DevExpress.XtraReports.UI.XRTableRow()
+        XRTableCell82 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell83 = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell84 = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellTen = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderTitleCell = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellTwo = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellThirteen = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellEleven = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderRowCellTwelve = New DevExpress.XtraReports.UI.XRTableCell()
         SetHeaderRowCellSixteen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderRowCellFourteen(New DevExpress.XtraReports.UI.XRTableCell())
-        SetHeaderValueCell(New DevExpress.XtraReports.UI.XRTableCell())
-        SetNestedGroupFooter(New DevExpress.XtraReports.UI.GroupFooterBand())
-        SetHeaderNoteLabel(New DevExpress.XtraReports.UI.XRLabel())
-        SetHeaderSideRule(New DevExpress.XtraReports.UI.XRLine())
-        SetHeaderCaptionLabel(New DevExpress.XtraReports.UI.XRLabel())
-        SetHeaderFooterLabel(New DevExpress.XtraReports.UI.XRLabel())
-        SetHeaderFooterNoteLabel(New DevExpress.XtraReports.UI.XRLabel())
-        SetHeaderBottomRule(New DevExpress.XtraReports.UI.XRLine())
-        SetGroupHeaderBand28(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        SetGroupFooterBand29(New DevExpress.XtraReports.UI.GroupFooterBand())
-        SetXRLabel36(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel37(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel38(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLabel39(New DevExpress.XtraReports.UI.XRLabel())
-        SetXRLine40(New DevExpress.XtraReports.UI.XRLine())
-        SetPageFooterBand61(New DevExpress.XtraReports.UI.PageFooterBand())
-        SetXRPageInfo62(New DevExpress.XtraReports.UI.XRPageInfo())
-        SetXRControlStyle65(New DevExpress.XtraReports.UI.XRControlStyle())
-        CType(GetXRTable8(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetXRTable18(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetHeaderTable(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetItemTable(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetXRTable73(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetXRTable80(), System.ComponentModel.ISupportInitialize).BeginInit()
+        HeaderRowCellFourteen = New DevExpress.XtraReports.UI.XRTableCell()
+        HeaderValueCell = New DevExpress.XtraReports.UI.XRTableCell()
+        NestedGroupFooter = New DevExpress.XtraReports.UI.GroupFooterBand()
+        HeaderNoteLabel = New DevExpress.XtraReports.UI.XRLabel()
+        HeaderSideRule = New DevExpress.XtraReports.UI.XRLine()
+        HeaderCaptionLabel = New DevExpress.XtraReports.UI.XRLabel()
+        HeaderFooterLabel = New DevExpress.XtraReports.UI.XRLabel()
+        HeaderFooterNoteLabel = New DevExpress.XtraReports.UI.XRLabel()
+        HeaderBottomRule = New DevExpress.XtraReports.UI.XRLine()
+        GroupHeaderBand28 = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        GroupFooterBand29 = New DevExpress.XtraReports.UI.GroupFooterBand()
+        XRLabel36 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel37 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel38 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLabel39 = New DevExpress.XtraReports.UI.XRLabel()
+        XRLine40 = New DevExpress.XtraReports.UI.XRLine()
+        PageFooterBand61 = New DevExpress.XtraReports.UI.PageFooterBand()
+        XRPageInfo62 = New DevExpress.XtraReports.UI.XRPageInfo()
+        XRControlStyle65 = New DevExpress.XtraReports.UI.XRControlStyle()
+        CType(XRTable8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(XRTable18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(HeaderTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(ItemTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(XRTable73, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(XRTable80, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
-        GetDetailBand1().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRLabel63(), GetXRLabel60(), GetXRLabel59(), GetXRLabel61(), GetXRLabel41(), GetXRLabel42(), GetXRLabel43(), GetXRLabel44(), GetXRLabel45(), GetXRLabel46(), GetXRLabel47(), GetXRLabel48(), GetXRLabel49(), GetXRLabel50(), GetXRLabel51(), GetXRLabel52(), GetXRLabel53(), GetXRLabel54(), GetXRLabel55(), GetXRLabel56(), GetXRLabel57(), GetXRLine58()})
-        GetDetailBand1().Dpi = 254.0!
-        GetDetailBand1().HeightF = 263.3958!
-        GetDetailBand1().Name = CallerVerifier.GetString2(-1142291141)
-        GetDetailBand1().Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        GetDetailBand1().PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBand
-        GetDetailBand1().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        GetXRLabel63().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373842))})
-        GetXRLabel63().Dpi = 254.0!
-        GetXRLabel63().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel63().LocationFloat = New DevExpress.Utils.PointFloat(1520.17!, 185.2085!)
-        GetXRLabel63().Name = CallerVerifier.GetString2(-1144784218)
-        GetXRLabel63().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel63().SizeF = New System.Drawing.SizeF(345.5671!, 55.56252!)
-        GetXRLabel63().StylePriority.UseFont = False
-        GetXRLabel63().Text = CallerVerifier.GetString2(-1144784218)
-        GetXRLabel60().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel60().Dpi = 254.0!
-        GetXRLabel60().LocationFloat = New DevExpress.Utils.PointFloat(1384.808!, 185.2084!)
-        GetXRLabel60().Name = CallerVerifier.GetString2(-1144784202)
-        GetXRLabel60().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel60().SizeF = New System.Drawing.SizeF(130.2438!, 55.56248!)
-        GetXRLabel60().StylePriority.UseBorders = False
-        GetXRLabel60().Text = CallerVerifier.GetString2(-1142092795)
-        GetXRLabel59().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373399))})
-        GetXRLabel59().Dpi = 254.0!
-        GetXRLabel59().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel59().LocationFloat = New DevExpress.Utils.PointFloat(2411.531!, 185.2084!)
-        GetXRLabel59().Name = CallerVerifier.GetString2(-1144180155)
-        GetXRLabel59().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel59().SizeF = New System.Drawing.SizeF(360.469!, 55.56252!)
-        GetXRLabel59().StylePriority.UseFont = False
-        GetXRLabel59().Text = CallerVerifier.GetString2(-1144180155)
+        DetailBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel63, XRLabel60, XRLabel59, GetXRLabel61(), XRLabel41, XRLabel42, XRLabel43, XRLabel44, XRLabel45, XRLabel46, XRLabel47, XRLabel48, XRLabel49, XRLabel50, XRLabel51, XRLabel52, XRLabel53, XRLabel54, XRLabel55, XRLabel56, XRLabel57, XRLine58})
+        DetailBand1.Dpi = 254.0!
+        DetailBand1.HeightF = 263.3958!
+        DetailBand1.Name = CallerVerifier.GetString2(-1142291141)
+        DetailBand1.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        DetailBand1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBand
+        DetailBand1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        XRLabel63.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373842))})
+        XRLabel63.Dpi = 254.0!
+        XRLabel63.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel63.LocationFloat = New DevExpress.Utils.PointFloat(1520.17!, 185.2085!)
+        XRLabel63.Name = CallerVerifier.GetString2(-1144784218)
+        XRLabel63.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel63.SizeF = New System.Drawing.SizeF(345.5671!, 55.56252!)
+        XRLabel63.StylePriority.UseFont = False
+        XRLabel63.Text = CallerVerifier.GetString2(-1144784218)
+        XRLabel60.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel60.Dpi = 254.0!
+        XRLabel60.LocationFloat = New DevExpress.Utils.PointFloat(1384.808!, 185.2084!)
+        XRLabel60.Name = CallerVerifier.GetString2(-1144784202)
+        XRLabel60.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel60.SizeF = New System.Drawing.SizeF(130.2438!, 55.56248!)
+        XRLabel60.StylePriority.UseBorders = False
+        XRLabel60.Text = CallerVerifier.GetString2(-1142092795)
+        XRLabel59.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373399))})
+        XRLabel59.Dpi = 254.0!
+        XRLabel59.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel59.LocationFloat = New DevExpress.Utils.PointFloat(2411.531!, 185.2084!)
+        XRLabel59.Name = CallerVerifier.GetString2(-1144180155)
+        XRLabel59.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel59.SizeF = New System.Drawing.SizeF(360.469!, 55.56252!)
+        XRLabel59.StylePriority.UseFont = False
+        XRLabel59.Text = CallerVerifier.GetString2(-1144180155)
         GetXRLabel61().Borders = DevExpress.XtraPrinting.BorderSide.None
         GetXRLabel61().Dpi = 254.0!
         GetXRLabel61().LocationFloat = New DevExpress.Utils.PointFloat(2281.885!, 185.2084!)
@@ -205,778 +205,778 @@ Partial Public NotInheritable Class BandedReport2
         GetXRLabel61().SizeF = New System.Drawing.SizeF(110.2705!, 55.5625!)
         GetXRLabel61().StylePriority.UseBorders = False
         GetXRLabel61().Text = CallerVerifier.GetString2(-1142276897)
-        GetXRLabel41().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373428))})
-        GetXRLabel41().Dpi = 254.0!
-        GetXRLabel41().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel41().LocationFloat = New DevExpress.Utils.PointFloat(1008.213!, 185.2084!)
-        GetXRLabel41().Name = CallerVerifier.GetString2(-1144784366)
-        GetXRLabel41().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel41().SizeF = New System.Drawing.SizeF(345.5671!, 55.56252!)
-        GetXRLabel41().StylePriority.UseFont = False
-        GetXRLabel41().Text = CallerVerifier.GetString2(-1144784366)
-        GetXRLabel42().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel42().Dpi = 254.0!
-        GetXRLabel42().LocationFloat = New DevExpress.Utils.PointFloat(692.7604!, 185.2085!)
-        GetXRLabel42().Name = CallerVerifier.GetString2(-1144783902)
-        GetXRLabel42().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel42().SizeF = New System.Drawing.SizeF(302.2229!, 55.56248!)
-        GetXRLabel42().StylePriority.UseBorders = False
-        GetXRLabel42().Text = CallerVerifier.GetString2(-1142277329)
-        GetXRLabel43().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373501))})
-        GetXRLabel43().Dpi = 254.0!
-        GetXRLabel43().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel43().LocationFloat = New DevExpress.Utils.PointFloat(318.0889!, 185.2085!)
-        GetXRLabel43().Name = CallerVerifier.GetString2(-1144176711)
-        GetXRLabel43().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel43().SizeF = New System.Drawing.SizeF(374.6715!, 55.56253!)
-        GetXRLabel43().StylePriority.UseFont = False
-        GetXRLabel43().Text = CallerVerifier.GetString2(-1144176711)
-        GetXRLabel44().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel44().Dpi = 254.0!
-        GetXRLabel44().LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 185.2085!)
-        GetXRLabel44().Name = CallerVerifier.GetString2(-1144176759)
-        GetXRLabel44().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel44().SizeF = New System.Drawing.SizeF(293.0887!, 55.56248!)
-        GetXRLabel44().StylePriority.UseBorders = False
-        GetXRLabel44().Text = CallerVerifier.GetString2(-1142277588)
-        GetXRLabel45().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373554))})
-        GetXRLabel45().Dpi = 254.0!
-        GetXRLabel45().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel45().LocationFloat = New DevExpress.Utils.PointFloat(1988.627!, 129.6459!)
-        GetXRLabel45().Name = CallerVerifier.GetString2(-1144784060)
-        GetXRLabel45().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel45().SizeF = New System.Drawing.SizeF(783.3732!, 55.56255!)
-        GetXRLabel45().StylePriority.UseFont = False
-        GetXRLabel45().Text = CallerVerifier.GetString2(-1144784060)
-        GetXRLabel46().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel46().Dpi = 254.0!
-        GetXRLabel46().LocationFloat = New DevExpress.Utils.PointFloat(1877.501!, 129.6459!)
-        GetXRLabel46().Name = CallerVerifier.GetString2(-1144784044)
-        GetXRLabel46().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel46().SizeF = New System.Drawing.SizeF(111.1254!, 55.5625!)
-        GetXRLabel46().StylePriority.UseBorders = False
-        GetXRLabel46().Text = CallerVerifier.GetString2(-1142277288)
-        GetXRLabel47().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373593))})
-        GetXRLabel47().Dpi = 254.0!
-        GetXRLabel47().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel47().LocationFloat = New DevExpress.Utils.PointFloat(1085.068!, 129.6458!)
-        GetXRLabel47().Name = CallerVerifier.GetString2(-1144783672)
-        GetXRLabel47().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel47().SizeF = New System.Drawing.SizeF(780.67!, 55.56255!)
-        GetXRLabel47().StylePriority.UseFont = False
-        GetXRLabel47().Text = CallerVerifier.GetString2(-1144783672)
-        GetXRLabel48().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel48().Dpi = 254.0!
-        GetXRLabel48().LocationFloat = New DevExpress.Utils.PointFloat(921.6249!, 129.6458!)
-        GetXRLabel48().Name = CallerVerifier.GetString2(-1144783656)
-        GetXRLabel48().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel48().SizeF = New System.Drawing.SizeF(150.8125!, 55.5625!)
-        GetXRLabel48().StylePriority.UseBorders = False
-        GetXRLabel48().Text = CallerVerifier.GetString2(-1142277627)
-        GetXRLabel49().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373614))})
-        GetXRLabel49().Dpi = 254.0!
-        GetXRLabel49().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel49().LocationFloat = New DevExpress.Utils.PointFloat(212.2553!, 129.6459!)
-        GetXRLabel49().Name = CallerVerifier.GetString2(-1144176772)
-        GetXRLabel49().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel49().SizeF = New System.Drawing.SizeF(696.1404!, 55.56256!)
-        GetXRLabel49().StylePriority.UseFont = False
-        GetXRLabel49().Text = CallerVerifier.GetString2(-1144176772)
-        GetXRLabel50().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel50().Dpi = 254.0!
-        GetXRLabel50().LocationFloat = New DevExpress.Utils.PointFloat(24.99993!, 129.6459!)
-        GetXRLabel50().Name = CallerVerifier.GetString2(-1144176820)
-        GetXRLabel50().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel50().SizeF = New System.Drawing.SizeF(174.625!, 55.5625!)
-        GetXRLabel50().StylePriority.UseBorders = False
-        GetXRLabel50().Text = CallerVerifier.GetString2(-1143016484)
-        GetXRLabel51().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel51().Dpi = 254.0!
-        GetXRLabel51().LocationFloat = New DevExpress.Utils.PointFloat(2281.885!, 74.08334!)
-        GetXRLabel51().Name = CallerVerifier.GetString2(-1144783801)
-        GetXRLabel51().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel51().SizeF = New System.Drawing.SizeF(129.6459!, 55.56249!)
-        GetXRLabel51().StylePriority.UseBorders = False
-        GetXRLabel51().Text = CallerVerifier.GetString2(-1144118397)
-        GetXRLabel52().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373183))})
-        GetXRLabel52().Dpi = 254.0!
-        GetXRLabel52().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel52().LocationFloat = New DevExpress.Utils.PointFloat(2411.531!, 74.08334!)
-        GetXRLabel52().Name = CallerVerifier.GetString2(-1144192830)
-        GetXRLabel52().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel52().SizeF = New System.Drawing.SizeF(360.4685!, 55.56254!)
-        GetXRLabel52().StylePriority.UseFont = False
-        GetXRLabel52().Text = CallerVerifier.GetString2(-1144192830)
-        GetXRLabel53().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel53().Dpi = 254.0!
-        GetXRLabel53().LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 74.08334!)
-        GetXRLabel53().Name = CallerVerifier.GetString2(-1144192887)
-        GetXRLabel53().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel53().SizeF = New System.Drawing.SizeF(174.625!, 55.5625!)
-        GetXRLabel53().StylePriority.UseBorders = False
-        GetXRLabel53().Text = CallerVerifier.GetString2(-1144167172)
-        GetXRLabel54().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373212))})
-        GetXRLabel54().Dpi = 254.0!
-        GetXRLabel54().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel54().LocationFloat = New DevExpress.Utils.PointFloat(212.2553!, 74.08334!)
-        GetXRLabel54().Name = CallerVerifier.GetString2(-1144180479)
-        GetXRLabel54().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel54().SizeF = New System.Drawing.SizeF(313.8171!, 55.56252!)
-        GetXRLabel54().StylePriority.UseFont = False
-        GetXRLabel54().Text = CallerVerifier.GetString2(-1144180479)
-        GetXRLabel55().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel55().Dpi = 254.0!
-        GetXRLabel55().LocationFloat = New DevExpress.Utils.PointFloat(536.6557!, 74.08334!)
-        GetXRLabel55().Name = CallerVerifier.GetString2(-1144178348)
-        GetXRLabel55().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel55().SizeF = New System.Drawing.SizeF(174.625!, 55.5625!)
-        GetXRLabel55().StylePriority.UseBorders = False
-        GetXRLabel55().Text = CallerVerifier.GetString2(-1144167659)
-        GetXRLabel56().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373225))})
-        GetXRLabel56().Dpi = 254.0!
-        GetXRLabel56().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, System.Drawing.FontStyle.Bold)
-        GetXRLabel56().LocationFloat = New DevExpress.Utils.PointFloat(728.479!, 74.08334!)
-        GetXRLabel56().Name = CallerVerifier.GetString2(-1144180011)
-        GetXRLabel56().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel56().SizeF = New System.Drawing.SizeF(1542.52!, 55.56255!)
-        GetXRLabel56().StylePriority.UseFont = False
-        GetXRLabel56().Text = CallerVerifier.GetString2(-1144180011)
-        GetXRLabel57().BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        GetXRLabel57().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel57().Dpi = 254.0!
-        GetXRLabel57().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
-        GetXRLabel57().LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 0!)
-        GetXRLabel57().Name = CallerVerifier.GetString2(-1144178409)
-        GetXRLabel57().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel57().SizeF = New System.Drawing.SizeF(2754.865!, 59.39584!)
-        GetXRLabel57().StylePriority.UseBackColor = False
-        GetXRLabel57().StylePriority.UseBorders = False
-        GetXRLabel57().StylePriority.UseFont = False
-        GetXRLabel57().StylePriority.UseTextAlignment = False
-        GetXRLabel57().Text = CallerVerifier.GetString2(-1142373312)
-        GetXRLabel57().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRLine58().Dpi = 254.0!
-        GetXRLine58().LineWidth = 3.0!
-        GetXRLine58().LocationFloat = New DevExpress.Utils.PointFloat(21.99975!, 254.2708!)
-        GetXRLine58().Name = CallerVerifier.GetString2(-1144178457)
-        GetXRLine58().SizeF = New System.Drawing.SizeF(2750.0!, 5.291672!)
-        GetTopMarginBand2().Dpi = 254.0!
-        GetTopMarginBand2().HeightF = 48.0!
-        GetTopMarginBand2().Name = CallerVerifier.GetString2(-1144179997)
-        GetTopMarginBand2().Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        GetTopMarginBand2().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        GetBottomMarginBand3().Dpi = 254.0!
-        GetBottomMarginBand3().HeightF = 95.0!
-        GetBottomMarginBand3().Name = CallerVerifier.GetString2(-1144179981)
-        GetBottomMarginBand3().Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        GetBottomMarginBand3().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        GetReportHeaderBand4().Dpi = 254.0!
-        GetReportHeaderBand4().HeightF = 0.0!
-        GetReportHeaderBand4().Name = CallerVerifier.GetString2(-1144180032)
-        GetReportFooterBand5().Dpi = 254.0!
-        GetReportFooterBand5().HeightF = 71.4375!
-        GetReportFooterBand5().Name = CallerVerifier.GetString2(-1144179827)
-        GetDetailReportBand6().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {GetDetailBand7(), GetGroupHeaderBand17(), GetGroupFooterBand27(), GetSecondaryDetailReport()})
-        GetDetailReportBand6().DataMember = CallerVerifier.GetString2(-1142373315)
-        GetDetailReportBand6().Dpi = 254.0!
-        GetDetailReportBand6().Level = 0
-        GetDetailReportBand6().Name = CallerVerifier.GetString2(-1144178469)
-        GetDetailReportBand6().ReportPrintOptions.PrintOnEmptyDataSource = False
-        GetDetailBand7().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRTable8(), GetXRTable18()})
-        GetDetailBand7().Dpi = 254.0!
-        GetDetailBand7().HeightF = 113.7708!
-        GetDetailBand7().KeepTogetherWithDetailReports = True
-        GetDetailBand7().Name = CallerVerifier.GetString2(-1142291388)
-        GetXRTable8().AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Bottom
-        GetXRTable8().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRTable8().Dpi = 254.0!
-        GetXRTable8().LocationFloat = New DevExpress.Utils.PointFloat(259.8803!, 60.85409!)
-        GetXRTable8().Name = CallerVerifier.GetString2(-1144178504)
-        GetXRTable8().Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {GetXRTableRow9()})
-        GetXRTable8().SizeF = New System.Drawing.SizeF(2233.708!, 52.91667!)
-        GetXRTable8().StylePriority.UseBorders = False
-        GetXRTableRow9().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {GetXRTableCell10(), GetXRTableCell11(), GetXRTableCell12(), GetXRTableCell13(), GetXRTableCell14(), GetXRTableCell15(), GetXRTableCell16()})
-        GetXRTableRow9().Dpi = 254.0!
-        GetXRTableRow9().Name = CallerVerifier.GetString2(-1144178551)
-        GetXRTableRow9().Weight = 1.0R
-        GetXRTableCell10().CanGrow = False
-        GetXRTableCell10().Dpi = 254.0!
-        GetXRTableCell10().Name = CallerVerifier.GetString2(-1144177862)
-        GetXRTableCell10().StylePriority.UseTextAlignment = False
+        XRLabel41.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373428))})
+        XRLabel41.Dpi = 254.0!
+        XRLabel41.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel41.LocationFloat = New DevExpress.Utils.PointFloat(1008.213!, 185.2084!)
+        XRLabel41.Name = CallerVerifier.GetString2(-1144784366)
+        XRLabel41.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel41.SizeF = New System.Drawing.SizeF(345.5671!, 55.56252!)
+        XRLabel41.StylePriority.UseFont = False
+        XRLabel41.Text = CallerVerifier.GetString2(-1144784366)
+        XRLabel42.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel42.Dpi = 254.0!
+        XRLabel42.LocationFloat = New DevExpress.Utils.PointFloat(692.7604!, 185.2085!)
+        XRLabel42.Name = CallerVerifier.GetString2(-1144783902)
+        XRLabel42.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel42.SizeF = New System.Drawing.SizeF(302.2229!, 55.56248!)
+        XRLabel42.StylePriority.UseBorders = False
+        XRLabel42.Text = CallerVerifier.GetString2(-1142277329)
+        XRLabel43.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373501))})
+        XRLabel43.Dpi = 254.0!
+        XRLabel43.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel43.LocationFloat = New DevExpress.Utils.PointFloat(318.0889!, 185.2085!)
+        XRLabel43.Name = CallerVerifier.GetString2(-1144176711)
+        XRLabel43.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel43.SizeF = New System.Drawing.SizeF(374.6715!, 55.56253!)
+        XRLabel43.StylePriority.UseFont = False
+        XRLabel43.Text = CallerVerifier.GetString2(-1144176711)
+        XRLabel44.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel44.Dpi = 254.0!
+        XRLabel44.LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 185.2085!)
+        XRLabel44.Name = CallerVerifier.GetString2(-1144176759)
+        XRLabel44.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel44.SizeF = New System.Drawing.SizeF(293.0887!, 55.56248!)
+        XRLabel44.StylePriority.UseBorders = False
+        XRLabel44.Text = CallerVerifier.GetString2(-1142277588)
+        XRLabel45.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373554))})
+        XRLabel45.Dpi = 254.0!
+        XRLabel45.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel45.LocationFloat = New DevExpress.Utils.PointFloat(1988.627!, 129.6459!)
+        XRLabel45.Name = CallerVerifier.GetString2(-1144784060)
+        XRLabel45.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel45.SizeF = New System.Drawing.SizeF(783.3732!, 55.56255!)
+        XRLabel45.StylePriority.UseFont = False
+        XRLabel45.Text = CallerVerifier.GetString2(-1144784060)
+        XRLabel46.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel46.Dpi = 254.0!
+        XRLabel46.LocationFloat = New DevExpress.Utils.PointFloat(1877.501!, 129.6459!)
+        XRLabel46.Name = CallerVerifier.GetString2(-1144784044)
+        XRLabel46.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel46.SizeF = New System.Drawing.SizeF(111.1254!, 55.5625!)
+        XRLabel46.StylePriority.UseBorders = False
+        XRLabel46.Text = CallerVerifier.GetString2(-1142277288)
+        XRLabel47.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373593))})
+        XRLabel47.Dpi = 254.0!
+        XRLabel47.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel47.LocationFloat = New DevExpress.Utils.PointFloat(1085.068!, 129.6458!)
+        XRLabel47.Name = CallerVerifier.GetString2(-1144783672)
+        XRLabel47.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel47.SizeF = New System.Drawing.SizeF(780.67!, 55.56255!)
+        XRLabel47.StylePriority.UseFont = False
+        XRLabel47.Text = CallerVerifier.GetString2(-1144783672)
+        XRLabel48.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel48.Dpi = 254.0!
+        XRLabel48.LocationFloat = New DevExpress.Utils.PointFloat(921.6249!, 129.6458!)
+        XRLabel48.Name = CallerVerifier.GetString2(-1144783656)
+        XRLabel48.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel48.SizeF = New System.Drawing.SizeF(150.8125!, 55.5625!)
+        XRLabel48.StylePriority.UseBorders = False
+        XRLabel48.Text = CallerVerifier.GetString2(-1142277627)
+        XRLabel49.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373614))})
+        XRLabel49.Dpi = 254.0!
+        XRLabel49.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel49.LocationFloat = New DevExpress.Utils.PointFloat(212.2553!, 129.6459!)
+        XRLabel49.Name = CallerVerifier.GetString2(-1144176772)
+        XRLabel49.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel49.SizeF = New System.Drawing.SizeF(696.1404!, 55.56256!)
+        XRLabel49.StylePriority.UseFont = False
+        XRLabel49.Text = CallerVerifier.GetString2(-1144176772)
+        XRLabel50.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel50.Dpi = 254.0!
+        XRLabel50.LocationFloat = New DevExpress.Utils.PointFloat(24.99993!, 129.6459!)
+        XRLabel50.Name = CallerVerifier.GetString2(-1144176820)
+        XRLabel50.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel50.SizeF = New System.Drawing.SizeF(174.625!, 55.5625!)
+        XRLabel50.StylePriority.UseBorders = False
+        XRLabel50.Text = CallerVerifier.GetString2(-1143016484)
+        XRLabel51.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel51.Dpi = 254.0!
+        XRLabel51.LocationFloat = New DevExpress.Utils.PointFloat(2281.885!, 74.08334!)
+        XRLabel51.Name = CallerVerifier.GetString2(-1144783801)
+        XRLabel51.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel51.SizeF = New System.Drawing.SizeF(129.6459!, 55.56249!)
+        XRLabel51.StylePriority.UseBorders = False
+        XRLabel51.Text = CallerVerifier.GetString2(-1144118397)
+        XRLabel52.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373183))})
+        XRLabel52.Dpi = 254.0!
+        XRLabel52.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel52.LocationFloat = New DevExpress.Utils.PointFloat(2411.531!, 74.08334!)
+        XRLabel52.Name = CallerVerifier.GetString2(-1144192830)
+        XRLabel52.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel52.SizeF = New System.Drawing.SizeF(360.4685!, 55.56254!)
+        XRLabel52.StylePriority.UseFont = False
+        XRLabel52.Text = CallerVerifier.GetString2(-1144192830)
+        XRLabel53.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel53.Dpi = 254.0!
+        XRLabel53.LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 74.08334!)
+        XRLabel53.Name = CallerVerifier.GetString2(-1144192887)
+        XRLabel53.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel53.SizeF = New System.Drawing.SizeF(174.625!, 55.5625!)
+        XRLabel53.StylePriority.UseBorders = False
+        XRLabel53.Text = CallerVerifier.GetString2(-1144167172)
+        XRLabel54.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373212))})
+        XRLabel54.Dpi = 254.0!
+        XRLabel54.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel54.LocationFloat = New DevExpress.Utils.PointFloat(212.2553!, 74.08334!)
+        XRLabel54.Name = CallerVerifier.GetString2(-1144180479)
+        XRLabel54.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel54.SizeF = New System.Drawing.SizeF(313.8171!, 55.56252!)
+        XRLabel54.StylePriority.UseFont = False
+        XRLabel54.Text = CallerVerifier.GetString2(-1144180479)
+        XRLabel55.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel55.Dpi = 254.0!
+        XRLabel55.LocationFloat = New DevExpress.Utils.PointFloat(536.6557!, 74.08334!)
+        XRLabel55.Name = CallerVerifier.GetString2(-1144178348)
+        XRLabel55.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel55.SizeF = New System.Drawing.SizeF(174.625!, 55.5625!)
+        XRLabel55.StylePriority.UseBorders = False
+        XRLabel55.Text = CallerVerifier.GetString2(-1144167659)
+        XRLabel56.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373225))})
+        XRLabel56.Dpi = 254.0!
+        XRLabel56.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, System.Drawing.FontStyle.Bold)
+        XRLabel56.LocationFloat = New DevExpress.Utils.PointFloat(728.479!, 74.08334!)
+        XRLabel56.Name = CallerVerifier.GetString2(-1144180011)
+        XRLabel56.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel56.SizeF = New System.Drawing.SizeF(1542.52!, 55.56255!)
+        XRLabel56.StylePriority.UseFont = False
+        XRLabel56.Text = CallerVerifier.GetString2(-1144180011)
+        XRLabel57.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        XRLabel57.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel57.Dpi = 254.0!
+        XRLabel57.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
+        XRLabel57.LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 0!)
+        XRLabel57.Name = CallerVerifier.GetString2(-1144178409)
+        XRLabel57.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel57.SizeF = New System.Drawing.SizeF(2754.865!, 59.39584!)
+        XRLabel57.StylePriority.UseBackColor = False
+        XRLabel57.StylePriority.UseBorders = False
+        XRLabel57.StylePriority.UseFont = False
+        XRLabel57.StylePriority.UseTextAlignment = False
+        XRLabel57.Text = CallerVerifier.GetString2(-1142373312)
+        XRLabel57.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRLine58.Dpi = 254.0!
+        XRLine58.LineWidth = 3.0!
+        XRLine58.LocationFloat = New DevExpress.Utils.PointFloat(21.99975!, 254.2708!)
+        XRLine58.Name = CallerVerifier.GetString2(-1144178457)
+        XRLine58.SizeF = New System.Drawing.SizeF(2750.0!, 5.291672!)
+        TopMarginBand2.Dpi = 254.0!
+        TopMarginBand2.HeightF = 48.0!
+        TopMarginBand2.Name = CallerVerifier.GetString2(-1144179997)
+        TopMarginBand2.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        TopMarginBand2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        BottomMarginBand3.Dpi = 254.0!
+        BottomMarginBand3.HeightF = 95.0!
+        BottomMarginBand3.Name = CallerVerifier.GetString2(-1144179981)
+        BottomMarginBand3.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        BottomMarginBand3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        ReportHeaderBand4.Dpi = 254.0!
+        ReportHeaderBand4.HeightF = 0.0!
+        ReportHeaderBand4.Name = CallerVerifier.GetString2(-1144180032)
+        ReportFooterBand5.Dpi = 254.0!
+        ReportFooterBand5.HeightF = 71.4375!
+        ReportFooterBand5.Name = CallerVerifier.GetString2(-1144179827)
+        DetailReportBand6.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {DetailBand7, GroupHeaderBand17, GroupFooterBand27, SecondaryDetailReport})
+        DetailReportBand6.DataMember = CallerVerifier.GetString2(-1142373315)
+        DetailReportBand6.Dpi = 254.0!
+        DetailReportBand6.Level = 0
+        DetailReportBand6.Name = CallerVerifier.GetString2(-1144178469)
+        DetailReportBand6.ReportPrintOptions.PrintOnEmptyDataSource = False
+        DetailBand7.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRTable8, XRTable18})
+        DetailBand7.Dpi = 254.0!
+        DetailBand7.HeightF = 113.7708!
+        DetailBand7.KeepTogetherWithDetailReports = True
+        DetailBand7.Name = CallerVerifier.GetString2(-1142291388)
+        XRTable8.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Bottom
+        XRTable8.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRTable8.Dpi = 254.0!
+        XRTable8.LocationFloat = New DevExpress.Utils.PointFloat(259.8803!, 60.85409!)
+        XRTable8.Name = CallerVerifier.GetString2(-1144178504)
+        XRTable8.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {XRTableRow9})
+        XRTable8.SizeF = New System.Drawing.SizeF(2233.708!, 52.91667!)
+        XRTable8.StylePriority.UseBorders = False
+        XRTableRow9.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell10, XRTableCell11, XRTableCell12, XRTableCell13, XRTableCell14, XRTableCell15, XRTableCell16})
+        XRTableRow9.Dpi = 254.0!
+        XRTableRow9.Name = CallerVerifier.GetString2(-1144178551)
+        XRTableRow9.Weight = 1.0R
+        XRTableCell10.CanGrow = False
+        XRTableCell10.Dpi = 254.0!
+        XRTableCell10.Name = CallerVerifier.GetString2(-1144177862)
+        XRTableCell10.StylePriority.UseTextAlignment = False
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetXRTableCell10().Summary = XrSummary1
-        GetXRTableCell10().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRTableCell10().Weight = 0.1039919797114225R
-        GetXRTableCell11().CanGrow = False
-        GetXRTableCell11().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373349), CallerVerifier.GetString2(-1144180126))})
-        GetXRTableCell11().Dpi = 254.0!
-        GetXRTableCell11().Name = CallerVerifier.GetString2(-1144177433)
-        GetXRTableCell11().StylePriority.UseTextAlignment = False
-        GetXRTableCell11().Text = CallerVerifier.GetString2(-1144177433)
-        GetXRTableCell11().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRTableCell11().Weight = 0.25452901879466033R
-        GetXRTableCell12().CanGrow = False
-        GetXRTableCell12().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372904))})
-        GetXRTableCell12().Dpi = 254.0!
-        GetXRTableCell12().Name = CallerVerifier.GetString2(-1144177461)
-        GetXRTableCell12().Text = CallerVerifier.GetString2(-1144177461)
-        GetXRTableCell12().Weight = 0.48777483535506794R
-        GetXRTableCell13().CanGrow = False
-        GetXRTableCell13().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372973))})
-        GetXRTableCell13().Dpi = 254.0!
-        GetXRTableCell13().Name = CallerVerifier.GetString2(-1144178529)
-        GetXRTableCell13().Text = CallerVerifier.GetString2(-1144178529)
-        GetXRTableCell13().Weight = 0.7036885388216387R
-        GetXRTableCell14().CanGrow = False
-        GetXRTableCell14().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373040), CallerVerifier.GetString2(-1144179510))})
-        GetXRTableCell14().Dpi = 254.0!
-        GetXRTableCell14().Name = CallerVerifier.GetString2(-1144178589)
-        GetXRTableCell14().StylePriority.UseTextAlignment = False
-        GetXRTableCell14().Text = CallerVerifier.GetString2(-1144178589)
-        GetXRTableCell14().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRTableCell14().Weight = 0.2966154356712398R
-        GetXRTableCell15().CanGrow = False
-        GetXRTableCell15().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373091), CallerVerifier.GetString2(-1144179510))})
-        GetXRTableCell15().Dpi = 254.0!
-        GetXRTableCell15().Name = CallerVerifier.GetString2(-1144178597)
-        GetXRTableCell15().StylePriority.UseTextAlignment = False
-        GetXRTableCell15().Text = CallerVerifier.GetString2(-1144178597)
-        GetXRTableCell15().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRTableCell15().Weight = 0.3095998346246639R
-        GetXRTableCell16().CanGrow = False
-        GetXRTableCell16().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372648), CallerVerifier.GetString2(-1144179510))})
-        GetXRTableCell16().Dpi = 254.0!
-        GetXRTableCell16().Name = CallerVerifier.GetString2(-1144178637)
-        GetXRTableCell16().StylePriority.UseTextAlignment = False
+        XRTableCell10.Summary = XrSummary1
+        XRTableCell10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRTableCell10.Weight = 0.1039919797114225R
+        XRTableCell11.CanGrow = False
+        XRTableCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373349), CallerVerifier.GetString2(-1144180126))})
+        XRTableCell11.Dpi = 254.0!
+        XRTableCell11.Name = CallerVerifier.GetString2(-1144177433)
+        XRTableCell11.StylePriority.UseTextAlignment = False
+        XRTableCell11.Text = CallerVerifier.GetString2(-1144177433)
+        XRTableCell11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRTableCell11.Weight = 0.25452901879466033R
+        XRTableCell12.CanGrow = False
+        XRTableCell12.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372904))})
+        XRTableCell12.Dpi = 254.0!
+        XRTableCell12.Name = CallerVerifier.GetString2(-1144177461)
+        XRTableCell12.Text = CallerVerifier.GetString2(-1144177461)
+        XRTableCell12.Weight = 0.48777483535506794R
+        XRTableCell13.CanGrow = False
+        XRTableCell13.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372973))})
+        XRTableCell13.Dpi = 254.0!
+        XRTableCell13.Name = CallerVerifier.GetString2(-1144178529)
+        XRTableCell13.Text = CallerVerifier.GetString2(-1144178529)
+        XRTableCell13.Weight = 0.7036885388216387R
+        XRTableCell14.CanGrow = False
+        XRTableCell14.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373040), CallerVerifier.GetString2(-1144179510))})
+        XRTableCell14.Dpi = 254.0!
+        XRTableCell14.Name = CallerVerifier.GetString2(-1144178589)
+        XRTableCell14.StylePriority.UseTextAlignment = False
+        XRTableCell14.Text = CallerVerifier.GetString2(-1144178589)
+        XRTableCell14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRTableCell14.Weight = 0.2966154356712398R
+        XRTableCell15.CanGrow = False
+        XRTableCell15.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373091), CallerVerifier.GetString2(-1144179510))})
+        XRTableCell15.Dpi = 254.0!
+        XRTableCell15.Name = CallerVerifier.GetString2(-1144178597)
+        XRTableCell15.StylePriority.UseTextAlignment = False
+        XRTableCell15.Text = CallerVerifier.GetString2(-1144178597)
+        XRTableCell15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRTableCell15.Weight = 0.3095998346246639R
+        XRTableCell16.CanGrow = False
+        XRTableCell16.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372648), CallerVerifier.GetString2(-1144179510))})
+        XRTableCell16.Dpi = 254.0!
+        XRTableCell16.Name = CallerVerifier.GetString2(-1144178637)
+        XRTableCell16.StylePriority.UseTextAlignment = False
         XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
         XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetXRTableCell16().Summary = XrSummary2
-        GetXRTableCell16().Text = CallerVerifier.GetString2(-1144178637)
-        GetXRTableCell16().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRTableCell16().Weight = 0.3244158192286277R
-        GetXRTable18().AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Top
-        GetXRTable18().BackColor = System.Drawing.Color.DarkGray
-        GetXRTable18().Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+        XRTableCell16.Summary = XrSummary2
+        XRTableCell16.Text = CallerVerifier.GetString2(-1144178637)
+        XRTableCell16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRTableCell16.Weight = 0.3244158192286277R
+        XRTable18.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Top
+        XRTable18.BackColor = System.Drawing.Color.DarkGray
+        XRTable18.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
             Or DevExpress.XtraPrinting.BorderSide.Right), DevExpress.XtraPrinting.BorderSide)
-        GetXRTable18().Dpi = 254.0!
-        GetXRTable18().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
-        GetXRTable18().LocationFloat = New DevExpress.Utils.PointFloat(259.8803!, 0!)
-        GetXRTable18().Name = CallerVerifier.GetString2(-1144177945)
-        GetXRTable18().Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {GetXRTableRow19()})
-        GetXRTable18().SizeF = New System.Drawing.SizeF(2233.709!, 60.85409!)
-        GetXRTable18().StylePriority.UseBackColor = False
-        GetXRTable18().StylePriority.UseBorders = False
-        GetXRTable18().StylePriority.UseFont = False
-        GetXRTable18().StylePriority.UseTextAlignment = False
-        GetXRTable18().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        GetXRTableRow19().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {GetXRTableCell20(), GetXRTableCell21(), GetXRTableCell22(), GetXRTableCell23(), GetXRTableCell24(), GetXRTableCell25(), GetXRTableCell26()})
-        GetXRTableRow19().Dpi = 254.0!
-        GetXRTableRow19().Name = CallerVerifier.GetString2(-1144177936)
-        GetXRTableRow19().Weight = 1.0R
-        GetXRTableCell20().CanGrow = False
-        GetXRTableCell20().Dpi = 254.0!
-        GetXRTableCell20().Name = CallerVerifier.GetString2(-1144177509)
-        GetXRTableCell20().Text = CallerVerifier.GetString2(-1144376843)
-        GetXRTableCell20().Weight = 0.10892779962988045R
-        GetXRTableCell21().CanGrow = False
-        GetXRTableCell21().Dpi = 254.0!
-        GetXRTableCell21().Name = CallerVerifier.GetString2(-1144177695)
-        GetXRTableCell21().Text = CallerVerifier.GetString2(-1144099425)
-        GetXRTableCell21().Weight = 0.26660977162394156R
-        GetXRTableCell22().CanGrow = False
-        GetXRTableCell22().Dpi = 254.0!
-        GetXRTableCell22().Name = CallerVerifier.GetString2(-1144177675)
-        GetXRTableCell22().Text = CallerVerifier.GetString2(-1144099841)
-        GetXRTableCell22().Weight = 0.5109263989273276R
-        GetXRTableCell23().CanGrow = False
-        GetXRTableCell23().Dpi = 254.0!
-        GetXRTableCell23().Name = CallerVerifier.GetString2(-1144177703)
-        GetXRTableCell23().Text = CallerVerifier.GetString2(-1142276878)
-        GetXRTableCell23().Weight = 0.7370878344690909R
-        GetXRTableCell24().CanGrow = False
-        GetXRTableCell24().Dpi = 254.0!
-        GetXRTableCell24().Name = CallerVerifier.GetString2(-1144177978)
-        GetXRTableCell24().StylePriority.UseTextAlignment = False
-        GetXRTableCell24().Text = CallerVerifier.GetString2(-1144149300)
-        GetXRTableCell24().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRTableCell24().Weight = 0.31069381162079984R
-        GetXRTableCell25().CanGrow = False
-        GetXRTableCell25().Dpi = 254.0!
-        GetXRTableCell25().Name = CallerVerifier.GetString2(-1144178006)
-        GetXRTableCell25().StylePriority.UseTextAlignment = False
-        GetXRTableCell25().Text = CallerVerifier.GetString2(-1144149295)
-        GetXRTableCell25().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRTableCell25().Weight = 0.3242945463073576R
-        GetXRTableCell26().CanGrow = False
-        GetXRTableCell26().Dpi = 254.0!
-        GetXRTableCell26().Name = CallerVerifier.GetString2(-1144177986)
-        GetXRTableCell26().StylePriority.UseTextAlignment = False
-        GetXRTableCell26().Text = CallerVerifier.GetString2(-1144357670)
-        GetXRTableCell26().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRTableCell26().Weight = 0.3398140169542876R
-        GetGroupHeaderBand17().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRLabel35(), GetXRPanel72()})
-        GetGroupHeaderBand17().Dpi = 254.0!
-        GetGroupHeaderBand17().HeightF = 92.60416!
-        GetGroupHeaderBand17().Name = CallerVerifier.GetString2(-1142276716)
-        GetXRLabel35().Dpi = 254.0!
-        GetXRLabel35().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 16.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
-        GetXRLabel35().LocationFloat = New DevExpress.Utils.PointFloat(679.5312!, 0!)
-        GetXRLabel35().Name = CallerVerifier.GetString2(-1144179759)
-        GetXRLabel35().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel35().SizeF = New System.Drawing.SizeF(781.6649!, 66.14584!)
-        GetXRLabel35().StylePriority.UseFont = False
-        GetXRLabel35().StylePriority.UseTextAlignment = False
-        GetXRLabel35().Text = CallerVerifier.GetString2(-1142372711)
-        GetXRLabel35().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRPanel72().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRPanel72().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRLabel70(), GetXRLabel69(), GetXRLabel67(), GetXRLabel66()})
-        GetXRPanel72().Dpi = 254.0!
-        GetXRPanel72().LocationFloat = New DevExpress.Utils.PointFloat(1479.325!, 0!)
-        GetXRPanel72().Name = CallerVerifier.GetString2(-1144180079)
-        GetXRPanel72().SizeF = New System.Drawing.SizeF(675.561!, 71.43751!)
-        GetXRPanel72().StylePriority.UseBorders = False
-        GetXRLabel70().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel70().CanGrow = False
-        GetXRLabel70().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(GetParameter68(), CallerVerifier.GetString2(-1144180353), CallerVerifier.GetString2(-1144180126))})
-        GetXRLabel70().Dpi = 254.0!
-        GetXRLabel70().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel70().LocationFloat = New DevExpress.Utils.PointFloat(126.0159!, 15.875!)
-        GetXRLabel70().Name = CallerVerifier.GetString2(-1144180107)
-        GetXRLabel70().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel70().SizeF = New System.Drawing.SizeF(196.4271!, 42.33334!)
-        GetXRLabel70().StylePriority.UseBorders = False
-        GetXRLabel70().StylePriority.UseFont = False
-        GetXRLabel70().Text = CallerVerifier.GetString2(-1144180155)
-        GetParameter68().Description = CallerVerifier.GetString2(-1144180139)
-        GetParameter68().Name = CallerVerifier.GetString2(-1144180139)
-        GetParameter68().Type = GetType(Date)
-        GetParameter68().Value = New Date(0L)
-        GetParameter68().Visible = False
-        GetXRLabel69().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel69().Dpi = 254.0!
-        GetXRLabel69().LocationFloat = New DevExpress.Utils.PointFloat(23.11761!, 15.875!)
-        GetXRLabel69().Name = CallerVerifier.GetString2(-1144180215)
-        GetXRLabel69().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel69().SizeF = New System.Drawing.SizeF(98.46228!, 42.33334!)
-        GetXRLabel69().StylePriority.UseBorders = False
-        GetXRLabel69().Text = CallerVerifier.GetString2(-1144180199)
-        GetXRLabel67().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel67().CanGrow = False
-        GetXRLabel67().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(GetParameter71(), CallerVerifier.GetString2(-1144180353), CallerVerifier.GetString2(-1144180126))})
-        GetXRLabel67().Dpi = 254.0!
-        GetXRLabel67().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
-        GetXRLabel67().LocationFloat = New DevExpress.Utils.PointFloat(448.9243!, 15.875!)
-        GetXRLabel67().Name = CallerVerifier.GetString2(-1144179734)
-        GetXRLabel67().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel67().SizeF = New System.Drawing.SizeF(201.6367!, 42.33334!)
-        GetXRLabel67().StylePriority.UseBorders = False
-        GetXRLabel67().StylePriority.UseFont = False
-        GetXRLabel67().Text = CallerVerifier.GetString2(-1144179734)
-        GetParameter71().Description = CallerVerifier.GetString2(-1144179718)
-        GetParameter71().Name = CallerVerifier.GetString2(-1144179718)
-        GetParameter71().Type = GetType(Date)
-        GetParameter71().Value = New Date(0L)
-        GetParameter71().Visible = False
-        GetXRLabel66().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel66().Dpi = 254.0!
-        GetXRLabel66().LocationFloat = New DevExpress.Utils.PointFloat(346.026!, 15.875!)
-        GetXRLabel66().Name = CallerVerifier.GetString2(-1144179728)
-        GetXRLabel66().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel66().SizeF = New System.Drawing.SizeF(98.46228!, 42.33334!)
-        GetXRLabel66().StylePriority.UseBorders = False
-        GetXRLabel66().Text = CallerVerifier.GetString2(-1144179776)
-        GetGroupFooterBand27().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRLabel33(), GetXRLabel34(), GetXRLabel31(), GetXRLine32(), GetXRLabel30()})
-        GetGroupFooterBand27().Dpi = 254.0!
-        GetGroupFooterBand27().HeightF = 124.3542!
-        GetGroupFooterBand27().Name = CallerVerifier.GetString2(-1142276239)
-        GetXRLabel33().BackColor = System.Drawing.Color.LightGray
-        GetXRLabel33().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel33().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372648))})
-        GetXRLabel33().Dpi = 254.0!
-        GetXRLabel33().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetXRLabel33().LocationFloat = New DevExpress.Utils.PointFloat(1991.855!, 37.04167!)
-        GetXRLabel33().Name = CallerVerifier.GetString2(-1144192957)
-        GetXRLabel33().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel33().SizeF = New System.Drawing.SizeF(288.897!, 62.31249!)
-        GetXRLabel33().StylePriority.UseBackColor = False
-        GetXRLabel33().StylePriority.UseBorders = False
-        GetXRLabel33().StylePriority.UseFont = False
-        GetXRLabel33().StylePriority.UseTextAlignment = False
+        XRTable18.Dpi = 254.0!
+        XRTable18.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
+        XRTable18.LocationFloat = New DevExpress.Utils.PointFloat(259.8803!, 0!)
+        XRTable18.Name = CallerVerifier.GetString2(-1144177945)
+        XRTable18.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {XRTableRow19})
+        XRTable18.SizeF = New System.Drawing.SizeF(2233.709!, 60.85409!)
+        XRTable18.StylePriority.UseBackColor = False
+        XRTable18.StylePriority.UseBorders = False
+        XRTable18.StylePriority.UseFont = False
+        XRTable18.StylePriority.UseTextAlignment = False
+        XRTable18.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        XRTableRow19.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell20, XRTableCell21, XRTableCell22, XRTableCell23, XRTableCell24, XRTableCell25, XRTableCell26})
+        XRTableRow19.Dpi = 254.0!
+        XRTableRow19.Name = CallerVerifier.GetString2(-1144177936)
+        XRTableRow19.Weight = 1.0R
+        XRTableCell20.CanGrow = False
+        XRTableCell20.Dpi = 254.0!
+        XRTableCell20.Name = CallerVerifier.GetString2(-1144177509)
+        XRTableCell20.Text = CallerVerifier.GetString2(-1144376843)
+        XRTableCell20.Weight = 0.10892779962988045R
+        XRTableCell21.CanGrow = False
+        XRTableCell21.Dpi = 254.0!
+        XRTableCell21.Name = CallerVerifier.GetString2(-1144177695)
+        XRTableCell21.Text = CallerVerifier.GetString2(-1144099425)
+        XRTableCell21.Weight = 0.26660977162394156R
+        XRTableCell22.CanGrow = False
+        XRTableCell22.Dpi = 254.0!
+        XRTableCell22.Name = CallerVerifier.GetString2(-1144177675)
+        XRTableCell22.Text = CallerVerifier.GetString2(-1144099841)
+        XRTableCell22.Weight = 0.5109263989273276R
+        XRTableCell23.CanGrow = False
+        XRTableCell23.Dpi = 254.0!
+        XRTableCell23.Name = CallerVerifier.GetString2(-1144177703)
+        XRTableCell23.Text = CallerVerifier.GetString2(-1142276878)
+        XRTableCell23.Weight = 0.7370878344690909R
+        XRTableCell24.CanGrow = False
+        XRTableCell24.Dpi = 254.0!
+        XRTableCell24.Name = CallerVerifier.GetString2(-1144177978)
+        XRTableCell24.StylePriority.UseTextAlignment = False
+        XRTableCell24.Text = CallerVerifier.GetString2(-1144149300)
+        XRTableCell24.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRTableCell24.Weight = 0.31069381162079984R
+        XRTableCell25.CanGrow = False
+        XRTableCell25.Dpi = 254.0!
+        XRTableCell25.Name = CallerVerifier.GetString2(-1144178006)
+        XRTableCell25.StylePriority.UseTextAlignment = False
+        XRTableCell25.Text = CallerVerifier.GetString2(-1144149295)
+        XRTableCell25.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRTableCell25.Weight = 0.3242945463073576R
+        XRTableCell26.CanGrow = False
+        XRTableCell26.Dpi = 254.0!
+        XRTableCell26.Name = CallerVerifier.GetString2(-1144177986)
+        XRTableCell26.StylePriority.UseTextAlignment = False
+        XRTableCell26.Text = CallerVerifier.GetString2(-1144357670)
+        XRTableCell26.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRTableCell26.Weight = 0.3398140169542876R
+        GroupHeaderBand17.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel35, XRPanel72})
+        GroupHeaderBand17.Dpi = 254.0!
+        GroupHeaderBand17.HeightF = 92.60416!
+        GroupHeaderBand17.Name = CallerVerifier.GetString2(-1142276716)
+        XRLabel35.Dpi = 254.0!
+        XRLabel35.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 16.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        XRLabel35.LocationFloat = New DevExpress.Utils.PointFloat(679.5312!, 0!)
+        XRLabel35.Name = CallerVerifier.GetString2(-1144179759)
+        XRLabel35.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel35.SizeF = New System.Drawing.SizeF(781.6649!, 66.14584!)
+        XRLabel35.StylePriority.UseFont = False
+        XRLabel35.StylePriority.UseTextAlignment = False
+        XRLabel35.Text = CallerVerifier.GetString2(-1142372711)
+        XRLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRPanel72.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRPanel72.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel70, XRLabel69, XRLabel67, XRLabel66})
+        XRPanel72.Dpi = 254.0!
+        XRPanel72.LocationFloat = New DevExpress.Utils.PointFloat(1479.325!, 0!)
+        XRPanel72.Name = CallerVerifier.GetString2(-1144180079)
+        XRPanel72.SizeF = New System.Drawing.SizeF(675.561!, 71.43751!)
+        XRPanel72.StylePriority.UseBorders = False
+        XRLabel70.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel70.CanGrow = False
+        XRLabel70.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Parameter68, CallerVerifier.GetString2(-1144180353), CallerVerifier.GetString2(-1144180126))})
+        XRLabel70.Dpi = 254.0!
+        XRLabel70.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel70.LocationFloat = New DevExpress.Utils.PointFloat(126.0159!, 15.875!)
+        XRLabel70.Name = CallerVerifier.GetString2(-1144180107)
+        XRLabel70.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel70.SizeF = New System.Drawing.SizeF(196.4271!, 42.33334!)
+        XRLabel70.StylePriority.UseBorders = False
+        XRLabel70.StylePriority.UseFont = False
+        XRLabel70.Text = CallerVerifier.GetString2(-1144180155)
+        Parameter68.Description = CallerVerifier.GetString2(-1144180139)
+        Parameter68.Name = CallerVerifier.GetString2(-1144180139)
+        Parameter68.Type = GetType(Date)
+        Parameter68.Value = New Date(0L)
+        Parameter68.Visible = False
+        XRLabel69.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel69.Dpi = 254.0!
+        XRLabel69.LocationFloat = New DevExpress.Utils.PointFloat(23.11761!, 15.875!)
+        XRLabel69.Name = CallerVerifier.GetString2(-1144180215)
+        XRLabel69.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel69.SizeF = New System.Drawing.SizeF(98.46228!, 42.33334!)
+        XRLabel69.StylePriority.UseBorders = False
+        XRLabel69.Text = CallerVerifier.GetString2(-1144180199)
+        XRLabel67.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel67.CanGrow = False
+        XRLabel67.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Parameter71, CallerVerifier.GetString2(-1144180353), CallerVerifier.GetString2(-1144180126))})
+        XRLabel67.Dpi = 254.0!
+        XRLabel67.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
+        XRLabel67.LocationFloat = New DevExpress.Utils.PointFloat(448.9243!, 15.875!)
+        XRLabel67.Name = CallerVerifier.GetString2(-1144179734)
+        XRLabel67.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel67.SizeF = New System.Drawing.SizeF(201.6367!, 42.33334!)
+        XRLabel67.StylePriority.UseBorders = False
+        XRLabel67.StylePriority.UseFont = False
+        XRLabel67.Text = CallerVerifier.GetString2(-1144179734)
+        Parameter71.Description = CallerVerifier.GetString2(-1144179718)
+        Parameter71.Name = CallerVerifier.GetString2(-1144179718)
+        Parameter71.Type = GetType(Date)
+        Parameter71.Value = New Date(0L)
+        Parameter71.Visible = False
+        XRLabel66.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel66.Dpi = 254.0!
+        XRLabel66.LocationFloat = New DevExpress.Utils.PointFloat(346.026!, 15.875!)
+        XRLabel66.Name = CallerVerifier.GetString2(-1144179728)
+        XRLabel66.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel66.SizeF = New System.Drawing.SizeF(98.46228!, 42.33334!)
+        XRLabel66.StylePriority.UseBorders = False
+        XRLabel66.Text = CallerVerifier.GetString2(-1144179776)
+        GroupFooterBand27.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel33, XRLabel34, XRLabel31, XRLine32, XRLabel30})
+        GroupFooterBand27.Dpi = 254.0!
+        GroupFooterBand27.HeightF = 124.3542!
+        GroupFooterBand27.Name = CallerVerifier.GetString2(-1142276239)
+        XRLabel33.BackColor = System.Drawing.Color.LightGray
+        XRLabel33.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel33.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142372648))})
+        XRLabel33.Dpi = 254.0!
+        XRLabel33.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        XRLabel33.LocationFloat = New DevExpress.Utils.PointFloat(1991.855!, 37.04167!)
+        XRLabel33.Name = CallerVerifier.GetString2(-1144192957)
+        XRLabel33.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel33.SizeF = New System.Drawing.SizeF(288.897!, 62.31249!)
+        XRLabel33.StylePriority.UseBackColor = False
+        XRLabel33.StylePriority.UseBorders = False
+        XRLabel33.StylePriority.UseFont = False
+        XRLabel33.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary3.IgnoreNullValues = True
         XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetXRLabel33().Summary = XrSummary3
-        GetXRLabel33().Text = CallerVerifier.GetString2(-1144192957)
-        GetXRLabel33().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRLabel34().BackColor = System.Drawing.Color.LightGray
-        GetXRLabel34().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel34().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373040))})
-        GetXRLabel34().Dpi = 254.0!
-        GetXRLabel34().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetXRLabel34().LocationFloat = New DevExpress.Utils.PointFloat(1445.978!, 37.04167!)
-        GetXRLabel34().Name = CallerVerifier.GetString2(-1144192544)
-        GetXRLabel34().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel34().SizeF = New System.Drawing.SizeF(267.0923!, 62.31249!)
-        GetXRLabel34().StylePriority.UseBackColor = False
-        GetXRLabel34().StylePriority.UseBorders = False
-        GetXRLabel34().StylePriority.UseFont = False
-        GetXRLabel34().StylePriority.UseTextAlignment = False
+        XRLabel33.Summary = XrSummary3
+        XRLabel33.Text = CallerVerifier.GetString2(-1144192957)
+        XRLabel33.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRLabel34.BackColor = System.Drawing.Color.LightGray
+        XRLabel34.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel34.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373040))})
+        XRLabel34.Dpi = 254.0!
+        XRLabel34.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        XRLabel34.LocationFloat = New DevExpress.Utils.PointFloat(1445.978!, 37.04167!)
+        XRLabel34.Name = CallerVerifier.GetString2(-1144192544)
+        XRLabel34.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel34.SizeF = New System.Drawing.SizeF(267.0923!, 62.31249!)
+        XRLabel34.StylePriority.UseBackColor = False
+        XRLabel34.StylePriority.UseBorders = False
+        XRLabel34.StylePriority.UseFont = False
+        XRLabel34.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary4.IgnoreNullValues = True
         XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetXRLabel34().Summary = XrSummary4
-        GetXRLabel34().Text = CallerVerifier.GetString2(-1144192544)
-        GetXRLabel34().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRLabel31().Dpi = 254.0!
-        GetXRLabel31().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
-        GetXRLabel31().LocationFloat = New DevExpress.Utils.PointFloat(981.7547!, 37.04167!)
-        GetXRLabel31().Name = CallerVerifier.GetString2(-1144193010)
-        GetXRLabel31().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel31().SizeF = New System.Drawing.SizeF(396.7243!, 62.31249!)
-        GetXRLabel31().StylePriority.UseFont = False
-        GetXRLabel31().Text = CallerVerifier.GetString2(-1144925404)
-        GetXRLine32().Dpi = 254.0!
-        GetXRLine32().LineWidth = 3.0!
-        GetXRLine32().LocationFloat = New DevExpress.Utils.PointFloat(1428.75!, 18.52083!)
-        GetXRLine32().Name = CallerVerifier.GetString2(-1144192728)
-        GetXRLine32().SizeF = New System.Drawing.SizeF(862.5416!, 5.0!)
-        GetXRLabel30().BackColor = System.Drawing.Color.LightGray
-        GetXRLabel30().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel30().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373091))})
-        GetXRLabel30().Dpi = 254.0!
-        GetXRLabel30().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetXRLabel30().LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 37.04167!)
-        GetXRLabel30().Name = CallerVerifier.GetString2(-1144178889)
-        GetXRLabel30().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel30().SizeF = New System.Drawing.SizeF(278.7842!, 62.31249!)
-        GetXRLabel30().StylePriority.UseBackColor = False
-        GetXRLabel30().StylePriority.UseBorders = False
-        GetXRLabel30().StylePriority.UseFont = False
-        GetXRLabel30().StylePriority.UseTextAlignment = False
+        XRLabel34.Summary = XrSummary4
+        XRLabel34.Text = CallerVerifier.GetString2(-1144192544)
+        XRLabel34.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRLabel31.Dpi = 254.0!
+        XRLabel31.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
+        XRLabel31.LocationFloat = New DevExpress.Utils.PointFloat(981.7547!, 37.04167!)
+        XRLabel31.Name = CallerVerifier.GetString2(-1144193010)
+        XRLabel31.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel31.SizeF = New System.Drawing.SizeF(396.7243!, 62.31249!)
+        XRLabel31.StylePriority.UseFont = False
+        XRLabel31.Text = CallerVerifier.GetString2(-1144925404)
+        XRLine32.Dpi = 254.0!
+        XRLine32.LineWidth = 3.0!
+        XRLine32.LocationFloat = New DevExpress.Utils.PointFloat(1428.75!, 18.52083!)
+        XRLine32.Name = CallerVerifier.GetString2(-1144192728)
+        XRLine32.SizeF = New System.Drawing.SizeF(862.5416!, 5.0!)
+        XRLabel30.BackColor = System.Drawing.Color.LightGray
+        XRLabel30.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel30.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373091))})
+        XRLabel30.Dpi = 254.0!
+        XRLabel30.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        XRLabel30.LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 37.04167!)
+        XRLabel30.Name = CallerVerifier.GetString2(-1144178889)
+        XRLabel30.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel30.SizeF = New System.Drawing.SizeF(278.7842!, 62.31249!)
+        XRLabel30.StylePriority.UseBackColor = False
+        XRLabel30.StylePriority.UseBorders = False
+        XRLabel30.StylePriority.UseFont = False
+        XRLabel30.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary5.IgnoreNullValues = True
         XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetXRLabel30().Summary = XrSummary5
-        GetXRLabel30().Text = CallerVerifier.GetString2(-1144178889)
-        GetXRLabel30().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetSecondaryDetailReport().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {GetDetailBand(), GetGroupHeaderBand(), GetNestedDetailReport()})
-        GetSecondaryDetailReport().DataMember = CallerVerifier.GetString2(-1142371650)
-        GetSecondaryDetailReport().Dpi = 254.0!
-        GetSecondaryDetailReport().Level = 0
-        GetSecondaryDetailReport().Name = CallerVerifier.GetString2(-1142291062)
-        GetSecondaryDetailReport().ReportPrintOptions.DetailCountOnEmptyDataSource = 0
-        GetSecondaryDetailReport().ReportPrintOptions.PrintOnEmptyDataSource = False
-        GetDetailBand().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetHeaderTable()})
-        GetDetailBand().Dpi = 254.0!
-        GetDetailBand().HeightF = 55.5625!
-        GetDetailBand().Name = CallerVerifier.GetString2(-1142292369)
-        GetHeaderTable().AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
-        GetHeaderTable().BackColor = System.Drawing.Color.Gainsboro
-        GetHeaderTable().BorderColor = System.Drawing.Color.Black
-        GetHeaderTable().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetHeaderTable().Dpi = 254.0!
-        GetHeaderTable().LocationFloat = New DevExpress.Utils.PointFloat(24.99993!, 0!)
-        GetHeaderTable().Name = CallerVerifier.GetString2(-1144177553)
-        GetHeaderTable().Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {GetHeaderTableRow()})
-        GetHeaderTable().SizeF = New System.Drawing.SizeF(2713.719!, 55.5625!)
-        GetHeaderTable().StylePriority.UseBackColor = False
-        GetHeaderTable().StylePriority.UseBorderColor = False
-        GetHeaderTable().StylePriority.UseBorders = False
-        GetHeaderTableRow().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {GetItemCellOne(), GetItemCellTwo(), GetItemCellThree(), GetItemCellFour(), GetItemCellFive(), GetItemCellSix(), GetItemCellSeven(), GetItemCellEight(), GetItemCellNine(), GetItemCellTen()})
-        GetHeaderTableRow().Dpi = 254.0!
-        GetHeaderTableRow().Name = CallerVerifier.GetString2(-1144192574)
-        GetHeaderTableRow().Weight = 1.0R
-        GetItemCellOne().CanGrow = False
-        GetItemCellOne().Dpi = 254.0!
-        GetItemCellOne().Name = CallerVerifier.GetString2(-1144179326)
-        GetItemCellOne().StylePriority.UseTextAlignment = False
+        XRLabel30.Summary = XrSummary5
+        XRLabel30.Text = CallerVerifier.GetString2(-1144178889)
+        XRLabel30.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        SecondaryDetailReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {DetailBand, GroupHeaderBand, NestedDetailReport})
+        SecondaryDetailReport.DataMember = CallerVerifier.GetString2(-1142371650)
+        SecondaryDetailReport.Dpi = 254.0!
+        SecondaryDetailReport.Level = 0
+        SecondaryDetailReport.Name = CallerVerifier.GetString2(-1142291062)
+        SecondaryDetailReport.ReportPrintOptions.DetailCountOnEmptyDataSource = 0
+        SecondaryDetailReport.ReportPrintOptions.PrintOnEmptyDataSource = False
+        DetailBand.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {HeaderTable})
+        DetailBand.Dpi = 254.0!
+        DetailBand.HeightF = 55.5625!
+        DetailBand.Name = CallerVerifier.GetString2(-1142292369)
+        HeaderTable.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
+        HeaderTable.BackColor = System.Drawing.Color.Gainsboro
+        HeaderTable.BorderColor = System.Drawing.Color.Black
+        HeaderTable.Borders = DevExpress.XtraPrinting.BorderSide.All
+        HeaderTable.Dpi = 254.0!
+        HeaderTable.LocationFloat = New DevExpress.Utils.PointFloat(24.99993!, 0!)
+        HeaderTable.Name = CallerVerifier.GetString2(-1144177553)
+        HeaderTable.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {HeaderTableRow})
+        HeaderTable.SizeF = New System.Drawing.SizeF(2713.719!, 55.5625!)
+        HeaderTable.StylePriority.UseBackColor = False
+        HeaderTable.StylePriority.UseBorderColor = False
+        HeaderTable.StylePriority.UseBorders = False
+        HeaderTableRow.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {ItemCellOne, ItemCellTwo, ItemCellThree, ItemCellFour, ItemCellFive, ItemCellSix, ItemCellSeven, ItemCellEight, ItemCellNine, ItemCellTen})
+        HeaderTableRow.Dpi = 254.0!
+        HeaderTableRow.Name = CallerVerifier.GetString2(-1144192574)
+        HeaderTableRow.Weight = 1.0R
+        ItemCellOne.CanGrow = False
+        ItemCellOne.Dpi = 254.0!
+        ItemCellOne.Name = CallerVerifier.GetString2(-1144179326)
+        ItemCellOne.StylePriority.UseTextAlignment = False
         XrSummary6.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetItemCellOne().Summary = XrSummary6
-        GetItemCellOne().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetItemCellOne().Weight = 0.10338725772534636R
-        GetItemCellTwo().CanGrow = False
-        GetItemCellTwo().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371684))})
-        GetItemCellTwo().Dpi = 254.0!
-        GetItemCellTwo().Name = CallerVerifier.GetString2(-1144179415)
-        GetItemCellTwo().StylePriority.UseTextAlignment = False
-        GetItemCellTwo().Text = CallerVerifier.GetString2(-1144179415)
-        GetItemCellTwo().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetItemCellTwo().Weight = 0.2130805809469515R
-        GetItemCellThree().CanGrow = False
-        GetItemCellThree().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371766))})
-        GetItemCellThree().Dpi = 254.0!
-        GetItemCellThree().Name = CallerVerifier.GetString2(-1144178956)
-        GetItemCellThree().Text = CallerVerifier.GetString2(-1144178956)
-        GetItemCellThree().Weight = 1.113891809476766R
-        GetItemCellFour().CanGrow = False
-        GetItemCellFour().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371802), CallerVerifier.GetString2(-1144795367))})
-        GetItemCellFour().Dpi = 254.0!
-        GetItemCellFour().Name = CallerVerifier.GetString2(-1144179117)
-        GetItemCellFour().StylePriority.UseTextAlignment = False
-        GetItemCellFour().Text = CallerVerifier.GetString2(-1144179117)
-        GetItemCellFour().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetItemCellFour().Weight = 0.19622973763113613R
-        GetItemCellFive().CanGrow = False
-        GetItemCellFive().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371821), CallerVerifier.GetString2(-1144795367))})
-        GetItemCellFive().Dpi = 254.0!
-        GetItemCellFive().Name = CallerVerifier.GetString2(-1144178716)
-        GetItemCellFive().StylePriority.UseTextAlignment = False
-        GetItemCellFive().Text = CallerVerifier.GetString2(-1144178716)
-        GetItemCellFive().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetItemCellFive().Weight = 0.219648496107267R
-        GetItemCellSix().CanGrow = False
-        GetItemCellSix().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371379), CallerVerifier.GetString2(-1144179510))})
-        GetItemCellSix().Dpi = 254.0!
-        GetItemCellSix().Name = CallerVerifier.GetString2(-1144178815)
-        GetItemCellSix().StylePriority.UseTextAlignment = False
-        GetItemCellSix().Text = CallerVerifier.GetString2(-1144178815)
-        GetItemCellSix().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetItemCellSix().Weight = 0.19512777917824237R
-        GetItemCellSeven().CanGrow = False
-        GetItemCellSeven().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371420), CallerVerifier.GetString2(-1144179510))})
-        GetItemCellSeven().Dpi = 254.0!
-        GetItemCellSeven().Name = CallerVerifier.GetString2(-1144178849)
-        GetItemCellSeven().StylePriority.UseTextAlignment = False
-        GetItemCellSeven().Text = CallerVerifier.GetString2(-1144178849)
-        GetItemCellSeven().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetItemCellSeven().Weight = 0.22114853212745986R
-        GetItemCellEight().CanGrow = False
-        GetItemCellEight().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371435), CallerVerifier.GetString2(-1144179510))})
-        GetItemCellEight().Dpi = 254.0!
-        GetItemCellEight().Name = CallerVerifier.GetString2(-1144178909)
-        GetItemCellEight().StylePriority.UseTextAlignment = False
-        GetItemCellEight().Text = CallerVerifier.GetString2(-1144178909)
-        GetItemCellEight().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetItemCellEight().Weight = 0.17420798807418061R
-        GetItemCellNine().CanGrow = False
-        GetItemCellNine().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371520), CallerVerifier.GetString2(-1144179510))})
-        GetItemCellNine().Dpi = 254.0!
-        GetItemCellNine().Name = CallerVerifier.GetString2(-1142292099)
-        GetItemCellNine().StylePriority.UseTextAlignment = False
-        GetItemCellNine().Text = CallerVerifier.GetString2(-1142292099)
-        GetItemCellNine().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetItemCellNine().Weight = 0.17562960554302143R
-        GetItemCellTen().CanGrow = False
-        GetItemCellTen().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371522), CallerVerifier.GetString2(-1144179510))})
-        GetItemCellTen().Dpi = 254.0!
-        GetItemCellTen().Name = CallerVerifier.GetString2(-1142292162)
-        GetItemCellTen().StylePriority.UseTextAlignment = False
+        ItemCellOne.Summary = XrSummary6
+        ItemCellOne.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        ItemCellOne.Weight = 0.10338725772534636R
+        ItemCellTwo.CanGrow = False
+        ItemCellTwo.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371684))})
+        ItemCellTwo.Dpi = 254.0!
+        ItemCellTwo.Name = CallerVerifier.GetString2(-1144179415)
+        ItemCellTwo.StylePriority.UseTextAlignment = False
+        ItemCellTwo.Text = CallerVerifier.GetString2(-1144179415)
+        ItemCellTwo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        ItemCellTwo.Weight = 0.2130805809469515R
+        ItemCellThree.CanGrow = False
+        ItemCellThree.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371766))})
+        ItemCellThree.Dpi = 254.0!
+        ItemCellThree.Name = CallerVerifier.GetString2(-1144178956)
+        ItemCellThree.Text = CallerVerifier.GetString2(-1144178956)
+        ItemCellThree.Weight = 1.113891809476766R
+        ItemCellFour.CanGrow = False
+        ItemCellFour.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371802), CallerVerifier.GetString2(-1144795367))})
+        ItemCellFour.Dpi = 254.0!
+        ItemCellFour.Name = CallerVerifier.GetString2(-1144179117)
+        ItemCellFour.StylePriority.UseTextAlignment = False
+        ItemCellFour.Text = CallerVerifier.GetString2(-1144179117)
+        ItemCellFour.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        ItemCellFour.Weight = 0.19622973763113613R
+        ItemCellFive.CanGrow = False
+        ItemCellFive.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371821), CallerVerifier.GetString2(-1144795367))})
+        ItemCellFive.Dpi = 254.0!
+        ItemCellFive.Name = CallerVerifier.GetString2(-1144178716)
+        ItemCellFive.StylePriority.UseTextAlignment = False
+        ItemCellFive.Text = CallerVerifier.GetString2(-1144178716)
+        ItemCellFive.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        ItemCellFive.Weight = 0.219648496107267R
+        ItemCellSix.CanGrow = False
+        ItemCellSix.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371379), CallerVerifier.GetString2(-1144179510))})
+        ItemCellSix.Dpi = 254.0!
+        ItemCellSix.Name = CallerVerifier.GetString2(-1144178815)
+        ItemCellSix.StylePriority.UseTextAlignment = False
+        ItemCellSix.Text = CallerVerifier.GetString2(-1144178815)
+        ItemCellSix.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        ItemCellSix.Weight = 0.19512777917824237R
+        ItemCellSeven.CanGrow = False
+        ItemCellSeven.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371420), CallerVerifier.GetString2(-1144179510))})
+        ItemCellSeven.Dpi = 254.0!
+        ItemCellSeven.Name = CallerVerifier.GetString2(-1144178849)
+        ItemCellSeven.StylePriority.UseTextAlignment = False
+        ItemCellSeven.Text = CallerVerifier.GetString2(-1144178849)
+        ItemCellSeven.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        ItemCellSeven.Weight = 0.22114853212745986R
+        ItemCellEight.CanGrow = False
+        ItemCellEight.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371435), CallerVerifier.GetString2(-1144179510))})
+        ItemCellEight.Dpi = 254.0!
+        ItemCellEight.Name = CallerVerifier.GetString2(-1144178909)
+        ItemCellEight.StylePriority.UseTextAlignment = False
+        ItemCellEight.Text = CallerVerifier.GetString2(-1144178909)
+        ItemCellEight.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        ItemCellEight.Weight = 0.17420798807418061R
+        ItemCellNine.CanGrow = False
+        ItemCellNine.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371520), CallerVerifier.GetString2(-1144179510))})
+        ItemCellNine.Dpi = 254.0!
+        ItemCellNine.Name = CallerVerifier.GetString2(-1142292099)
+        ItemCellNine.StylePriority.UseTextAlignment = False
+        ItemCellNine.Text = CallerVerifier.GetString2(-1142292099)
+        ItemCellNine.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        ItemCellNine.Weight = 0.17562960554302143R
+        ItemCellTen.CanGrow = False
+        ItemCellTen.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371522), CallerVerifier.GetString2(-1144179510))})
+        ItemCellTen.Dpi = 254.0!
+        ItemCellTen.Name = CallerVerifier.GetString2(-1142292162)
+        ItemCellTen.StylePriority.UseTextAlignment = False
         XrSummary7.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        GetItemCellTen().Summary = XrSummary7
-        GetItemCellTen().Text = CallerVerifier.GetString2(-1142292162)
-        GetItemCellTen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetItemCellTen().Weight = 0.23636603200546677R
-        GetGroupHeaderBand().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetItemTable()})
-        GetGroupHeaderBand().Dpi = 254.0!
-        GetGroupHeaderBand().HeightF = 127.0!
-        GetGroupHeaderBand().Name = CallerVerifier.GetString2(-1142276139)
-        GetItemTable().AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
-        GetItemTable().BackColor = System.Drawing.Color.Silver
-        GetItemTable().BorderColor = System.Drawing.Color.Black
-        GetItemTable().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetItemTable().Dpi = 254.0!
-        GetItemTable().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetItemTable().LocationFloat = New DevExpress.Utils.PointFloat(21.99975!, 25.00001!)
-        GetItemTable().Name = CallerVerifier.GetString2(-1144178174)
-        GetItemTable().Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {GetItemTableRow()})
-        GetItemTable().SizeF = New System.Drawing.SizeF(2713.719!, 97.89568!)
-        GetItemTable().StylePriority.UseBackColor = False
-        GetItemTable().StylePriority.UseBorderColor = False
-        GetItemTable().StylePriority.UseBorders = False
-        GetItemTable().StylePriority.UseFont = False
-        GetItemTable().StylePriority.UseTextAlignment = False
-        GetItemTable().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        GetItemTableRow().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {GetItemRowCellOne(), GetItemRowCellTwo(), GetItemRowCellThree(), GetItemRowCellFour(), GetItemRowCellFive(), GetItemRowCellSix(), GetItemRowCellSeven(), GetItemRowCellEight(), GetItemRowCellNine(), GetItemRowCellTen()})
-        GetItemTableRow().Dpi = 254.0!
-        GetItemTableRow().Name = CallerVerifier.GetString2(-1144192757)
-        GetItemTableRow().Weight = 1.0R
-        GetItemRowCellOne().CanGrow = False
-        GetItemRowCellOne().Dpi = 254.0!
-        GetItemRowCellOne().Name = CallerVerifier.GetString2(-1144177794)
-        GetItemRowCellOne().StylePriority.UseTextAlignment = False
-        GetItemRowCellOne().Text = CallerVerifier.GetString2(-1144376843)
-        GetItemRowCellOne().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellOne().Weight = 0.10892779962988045R
-        GetItemRowCellTwo().CanGrow = False
-        GetItemRowCellTwo().Dpi = 254.0!
-        GetItemRowCellTwo().Name = CallerVerifier.GetString2(-1144177854)
-        GetItemRowCellTwo().StylePriority.UseTextAlignment = False
-        GetItemRowCellTwo().Text = CallerVerifier.GetString2(-1144246835)
-        GetItemRowCellTwo().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellTwo().Weight = 0.2244995803838031R
-        GetItemRowCellThree().CanGrow = False
-        GetItemRowCellThree().Dpi = 254.0!
-        GetItemRowCellThree().Name = CallerVerifier.GetString2(-1144177441)
-        GetItemRowCellThree().StylePriority.UseTextAlignment = False
-        GetItemRowCellThree().Text = CallerVerifier.GetString2(-1144246832)
-        GetItemRowCellThree().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellThree().Weight = 1.1735858083852293R
-        GetItemRowCellFour().CanGrow = False
-        GetItemRowCellFour().Dpi = 254.0!
-        GetItemRowCellFour().Name = CallerVerifier.GetString2(-1144177587)
-        GetItemRowCellFour().StylePriority.UseTextAlignment = False
-        GetItemRowCellFour().Text = CallerVerifier.GetString2(-1144234618)
-        GetItemRowCellFour().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellFour().Weight = 0.20674542688317082R
-        GetItemRowCellFive().CanGrow = False
-        GetItemRowCellFive().Dpi = 254.0!
-        GetItemRowCellFive().Name = CallerVerifier.GetString2(-1144177583)
-        GetItemRowCellFive().StylePriority.UseTextAlignment = False
-        GetItemRowCellFive().Text = CallerVerifier.GetString2(-1143394968)
-        GetItemRowCellFive().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellFive().Weight = 0.23756240830186287R
-        GetItemRowCellSix().CanGrow = False
-        GetItemRowCellSix().Dpi = 254.0!
-        GetItemRowCellSix().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
-        GetItemRowCellSix().Multiline = True
-        GetItemRowCellSix().Name = CallerVerifier.GetString2(-1144177627)
-        GetItemRowCellSix().StylePriority.UseFont = False
-        GetItemRowCellSix().StylePriority.UseTextAlignment = False
-        GetItemRowCellSix().Text = CallerVerifier.GetString2(-1144099913)
-        GetItemRowCellSix().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellSix().Weight = 0.1994421359609252R
-        GetItemRowCellSeven().CanGrow = False
-        GetItemRowCellSeven().Dpi = 254.0!
-        GetItemRowCellSeven().Name = CallerVerifier.GetString2(-1144179482)
-        GetItemRowCellSeven().StylePriority.UseTextAlignment = False
-        GetItemRowCellSeven().Text = CallerVerifier.GetString2(-1143361819)
-        GetItemRowCellSeven().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellSeven().Weight = 0.23299965421292976R
-        GetItemRowCellEight().CanGrow = False
-        GetItemRowCellEight().Dpi = 254.0!
-        GetItemRowCellEight().Name = CallerVerifier.GetString2(-1144179558)
-        GetItemRowCellEight().StylePriority.UseTextAlignment = False
-        GetItemRowCellEight().Text = CallerVerifier.GetString2(-1142276161)
-        GetItemRowCellEight().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellEight().Weight = 0.18354372631046237R
-        GetItemRowCellNine().CanGrow = False
-        GetItemRowCellNine().Dpi = 254.0!
-        GetItemRowCellNine().Name = CallerVerifier.GetString2(-1144179673)
-        GetItemRowCellNine().StylePriority.UseTextAlignment = False
-        GetItemRowCellNine().Text = CallerVerifier.GetString2(-1144212019)
-        GetItemRowCellNine().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellNine().Weight = 0.1864899633707845R
-        GetItemRowCellTen().CanGrow = False
-        GetItemRowCellTen().Dpi = 254.0!
-        GetItemRowCellTen().Name = CallerVerifier.GetString2(-1144179688)
-        GetItemRowCellTen().StylePriority.UseTextAlignment = False
-        GetItemRowCellTen().Text = CallerVerifier.GetString2(-1144031158)
-        GetItemRowCellTen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetItemRowCellTen().Weight = 0.24758471890771616R
-        GetNestedDetailReport().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {GetNestedDetailBand(), GetNestedGroupHeader(), GetNestedGroupFooter()})
-        GetNestedDetailReport().DataMember = CallerVerifier.GetString2(-1142371094)
-        GetNestedDetailReport().Dpi = 254.0!
-        GetNestedDetailReport().Level = 0
-        GetNestedDetailReport().Name = CallerVerifier.GetString2(-1144819403)
-        GetNestedDetailReport().ReportPrintOptions.DetailCountOnEmptyDataSource = 0
-        GetNestedDetailReport().ReportPrintOptions.PrintOnEmptyDataSource = False
-        GetNestedDetailBand().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRTable73()})
-        GetNestedDetailBand().Dpi = 254.0!
-        GetNestedDetailBand().HeightF = 58.20834!
-        GetNestedDetailBand().Name = CallerVerifier.GetString2(-1144180372)
-        GetXRTable73().AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
-        GetXRTable73().BorderColor = System.Drawing.Color.Gray
-        GetXRTable73().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRTable73().Dpi = 254.0!
-        GetXRTable73().LocationFloat = New DevExpress.Utils.PointFloat(59.11489!, 0!)
-        GetXRTable73().Name = CallerVerifier.GetString2(-1144192527)
-        GetXRTable73().Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {GetXRTableRow74()})
-        GetXRTable73().SizeF = New System.Drawing.SizeF(2729.593!, 58.20834!)
-        GetXRTable73().StylePriority.UseBorderColor = False
-        GetXRTable73().StylePriority.UseBorders = False
-        GetXRTableRow74().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {GetXRTableCell75(), GetXRTableCell76(), GetXRTableCell77(), GetHeaderRowCellFive(), GetHeaderRowCellFour(), GetHeaderRowCellOne(), GetHeaderRowCellThree(), GetHeaderRowCellSix(), GetHeaderRowCellSeven(), GetHeaderRowCellEight(), GetHeaderRowCellNine(), GetHeaderRowCellFifteen()})
-        GetXRTableRow74().Dpi = 254.0!
-        GetXRTableRow74().Name = CallerVerifier.GetString2(-1144178271)
-        GetXRTableRow74().Weight = 1.0R
-        GetXRTableCell75().CanGrow = False
-        GetXRTableCell75().Dpi = 254.0!
-        GetXRTableCell75().Name = CallerVerifier.GetString2(-1144178182)
-        GetXRTableCell75().StylePriority.UseTextAlignment = False
+        ItemCellTen.Summary = XrSummary7
+        ItemCellTen.Text = CallerVerifier.GetString2(-1142292162)
+        ItemCellTen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        ItemCellTen.Weight = 0.23636603200546677R
+        GroupHeaderBand.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {ItemTable})
+        GroupHeaderBand.Dpi = 254.0!
+        GroupHeaderBand.HeightF = 127.0!
+        GroupHeaderBand.Name = CallerVerifier.GetString2(-1142276139)
+        ItemTable.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
+        ItemTable.BackColor = System.Drawing.Color.Silver
+        ItemTable.BorderColor = System.Drawing.Color.Black
+        ItemTable.Borders = DevExpress.XtraPrinting.BorderSide.All
+        ItemTable.Dpi = 254.0!
+        ItemTable.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        ItemTable.LocationFloat = New DevExpress.Utils.PointFloat(21.99975!, 25.00001!)
+        ItemTable.Name = CallerVerifier.GetString2(-1144178174)
+        ItemTable.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {ItemTableRow})
+        ItemTable.SizeF = New System.Drawing.SizeF(2713.719!, 97.89568!)
+        ItemTable.StylePriority.UseBackColor = False
+        ItemTable.StylePriority.UseBorderColor = False
+        ItemTable.StylePriority.UseBorders = False
+        ItemTable.StylePriority.UseFont = False
+        ItemTable.StylePriority.UseTextAlignment = False
+        ItemTable.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        ItemTableRow.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {ItemRowCellOne, ItemRowCellTwo, ItemRowCellThree, ItemRowCellFour, ItemRowCellFive, ItemRowCellSix, ItemRowCellSeven, ItemRowCellEight, ItemRowCellNine, ItemRowCellTen})
+        ItemTableRow.Dpi = 254.0!
+        ItemTableRow.Name = CallerVerifier.GetString2(-1144192757)
+        ItemTableRow.Weight = 1.0R
+        ItemRowCellOne.CanGrow = False
+        ItemRowCellOne.Dpi = 254.0!
+        ItemRowCellOne.Name = CallerVerifier.GetString2(-1144177794)
+        ItemRowCellOne.StylePriority.UseTextAlignment = False
+        ItemRowCellOne.Text = CallerVerifier.GetString2(-1144376843)
+        ItemRowCellOne.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellOne.Weight = 0.10892779962988045R
+        ItemRowCellTwo.CanGrow = False
+        ItemRowCellTwo.Dpi = 254.0!
+        ItemRowCellTwo.Name = CallerVerifier.GetString2(-1144177854)
+        ItemRowCellTwo.StylePriority.UseTextAlignment = False
+        ItemRowCellTwo.Text = CallerVerifier.GetString2(-1144246835)
+        ItemRowCellTwo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellTwo.Weight = 0.2244995803838031R
+        ItemRowCellThree.CanGrow = False
+        ItemRowCellThree.Dpi = 254.0!
+        ItemRowCellThree.Name = CallerVerifier.GetString2(-1144177441)
+        ItemRowCellThree.StylePriority.UseTextAlignment = False
+        ItemRowCellThree.Text = CallerVerifier.GetString2(-1144246832)
+        ItemRowCellThree.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellThree.Weight = 1.1735858083852293R
+        ItemRowCellFour.CanGrow = False
+        ItemRowCellFour.Dpi = 254.0!
+        ItemRowCellFour.Name = CallerVerifier.GetString2(-1144177587)
+        ItemRowCellFour.StylePriority.UseTextAlignment = False
+        ItemRowCellFour.Text = CallerVerifier.GetString2(-1144234618)
+        ItemRowCellFour.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellFour.Weight = 0.20674542688317082R
+        ItemRowCellFive.CanGrow = False
+        ItemRowCellFive.Dpi = 254.0!
+        ItemRowCellFive.Name = CallerVerifier.GetString2(-1144177583)
+        ItemRowCellFive.StylePriority.UseTextAlignment = False
+        ItemRowCellFive.Text = CallerVerifier.GetString2(-1143394968)
+        ItemRowCellFive.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellFive.Weight = 0.23756240830186287R
+        ItemRowCellSix.CanGrow = False
+        ItemRowCellSix.Dpi = 254.0!
+        ItemRowCellSix.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
+        ItemRowCellSix.Multiline = True
+        ItemRowCellSix.Name = CallerVerifier.GetString2(-1144177627)
+        ItemRowCellSix.StylePriority.UseFont = False
+        ItemRowCellSix.StylePriority.UseTextAlignment = False
+        ItemRowCellSix.Text = CallerVerifier.GetString2(-1144099913)
+        ItemRowCellSix.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellSix.Weight = 0.1994421359609252R
+        ItemRowCellSeven.CanGrow = False
+        ItemRowCellSeven.Dpi = 254.0!
+        ItemRowCellSeven.Name = CallerVerifier.GetString2(-1144179482)
+        ItemRowCellSeven.StylePriority.UseTextAlignment = False
+        ItemRowCellSeven.Text = CallerVerifier.GetString2(-1143361819)
+        ItemRowCellSeven.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellSeven.Weight = 0.23299965421292976R
+        ItemRowCellEight.CanGrow = False
+        ItemRowCellEight.Dpi = 254.0!
+        ItemRowCellEight.Name = CallerVerifier.GetString2(-1144179558)
+        ItemRowCellEight.StylePriority.UseTextAlignment = False
+        ItemRowCellEight.Text = CallerVerifier.GetString2(-1142276161)
+        ItemRowCellEight.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellEight.Weight = 0.18354372631046237R
+        ItemRowCellNine.CanGrow = False
+        ItemRowCellNine.Dpi = 254.0!
+        ItemRowCellNine.Name = CallerVerifier.GetString2(-1144179673)
+        ItemRowCellNine.StylePriority.UseTextAlignment = False
+        ItemRowCellNine.Text = CallerVerifier.GetString2(-1144212019)
+        ItemRowCellNine.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellNine.Weight = 0.1864899633707845R
+        ItemRowCellTen.CanGrow = False
+        ItemRowCellTen.Dpi = 254.0!
+        ItemRowCellTen.Name = CallerVerifier.GetString2(-1144179688)
+        ItemRowCellTen.StylePriority.UseTextAlignment = False
+        ItemRowCellTen.Text = CallerVerifier.GetString2(-1144031158)
+        ItemRowCellTen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        ItemRowCellTen.Weight = 0.24758471890771616R
+        NestedDetailReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {NestedDetailBand, NestedGroupHeader, NestedGroupFooter})
+        NestedDetailReport.DataMember = CallerVerifier.GetString2(-1142371094)
+        NestedDetailReport.Dpi = 254.0!
+        NestedDetailReport.Level = 0
+        NestedDetailReport.Name = CallerVerifier.GetString2(-1144819403)
+        NestedDetailReport.ReportPrintOptions.DetailCountOnEmptyDataSource = 0
+        NestedDetailReport.ReportPrintOptions.PrintOnEmptyDataSource = False
+        NestedDetailBand.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRTable73})
+        NestedDetailBand.Dpi = 254.0!
+        NestedDetailBand.HeightF = 58.20834!
+        NestedDetailBand.Name = CallerVerifier.GetString2(-1144180372)
+        XRTable73.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
+        XRTable73.BorderColor = System.Drawing.Color.Gray
+        XRTable73.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRTable73.Dpi = 254.0!
+        XRTable73.LocationFloat = New DevExpress.Utils.PointFloat(59.11489!, 0!)
+        XRTable73.Name = CallerVerifier.GetString2(-1144192527)
+        XRTable73.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {XRTableRow74})
+        XRTable73.SizeF = New System.Drawing.SizeF(2729.593!, 58.20834!)
+        XRTable73.StylePriority.UseBorderColor = False
+        XRTable73.StylePriority.UseBorders = False
+        XRTableRow74.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell75, XRTableCell76, XRTableCell77, HeaderRowCellFive, HeaderRowCellFour, HeaderRowCellOne, HeaderRowCellThree, HeaderRowCellSix, HeaderRowCellSeven, HeaderRowCellEight, HeaderRowCellNine, GetHeaderRowCellFifteen()})
+        XRTableRow74.Dpi = 254.0!
+        XRTableRow74.Name = CallerVerifier.GetString2(-1144178271)
+        XRTableRow74.Weight = 1.0R
+        XRTableCell75.CanGrow = False
+        XRTableCell75.Dpi = 254.0!
+        XRTableCell75.Name = CallerVerifier.GetString2(-1144178182)
+        XRTableCell75.StylePriority.UseTextAlignment = False
         XrSummary8.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetXRTableCell75().Summary = XrSummary8
-        GetXRTableCell75().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRTableCell75().Weight = 0.1039919797114225R
-        GetXRTableCell76().CanGrow = False
-        GetXRTableCell76().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371131))})
-        GetXRTableCell76().Dpi = 254.0!
-        GetXRTableCell76().Name = CallerVerifier.GetString2(-1144178212)
-        GetXRTableCell76().StylePriority.UseTextAlignment = False
-        GetXRTableCell76().Text = CallerVerifier.GetString2(-1144178212)
-        GetXRTableCell76().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRTableCell76().Weight = 0.21432603401642578R
-        GetXRTableCell77().CanGrow = False
-        GetXRTableCell77().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371192))})
-        GetXRTableCell77().Dpi = 254.0!
-        GetXRTableCell77().Name = CallerVerifier.GetString2(-1144192269)
-        GetXRTableCell77().Text = CallerVerifier.GetString2(-1144192269)
-        GetXRTableCell77().Weight = 0.9954226588528614R
-        GetHeaderRowCellFive().CanGrow = False
-        GetHeaderRowCellFive().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371215))})
-        GetHeaderRowCellFive().Dpi = 254.0!
-        GetHeaderRowCellFive().Name = CallerVerifier.GetString2(-1144192630)
-        GetHeaderRowCellFive().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellFive().Text = CallerVerifier.GetString2(-1144192630)
-        GetHeaderRowCellFive().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetHeaderRowCellFive().Weight = 0.12330180398508495R
-        GetHeaderRowCellFour().CanGrow = False
-        GetHeaderRowCellFour().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371802), CallerVerifier.GetString2(-1144795367))})
-        GetHeaderRowCellFour().Dpi = 254.0!
-        GetHeaderRowCellFour().Name = CallerVerifier.GetString2(-1144178307)
-        GetHeaderRowCellFour().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellFour().Text = CallerVerifier.GetString2(-1144178307)
-        GetHeaderRowCellFour().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellFour().Weight = 0.17961908466483578R
-        GetHeaderRowCellOne().CanGrow = False
-        GetHeaderRowCellOne().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371821), CallerVerifier.GetString2(-1144795367))})
-        GetHeaderRowCellOne().Dpi = 254.0!
-        GetHeaderRowCellOne().Name = CallerVerifier.GetString2(-1144178327)
-        GetHeaderRowCellOne().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellOne().Text = CallerVerifier.GetString2(-1144178327)
-        GetHeaderRowCellOne().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellOne().Weight = 0.1997457230538337R
-        GetHeaderRowCellThree().CanGrow = False
-        GetHeaderRowCellThree().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370842), CallerVerifier.GetString2(-1144795367))})
-        GetHeaderRowCellThree().Dpi = 254.0!
-        GetHeaderRowCellThree().Name = CallerVerifier.GetString2(-1144178641)
-        GetHeaderRowCellThree().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellThree().Text = CallerVerifier.GetString2(-1144178641)
-        GetHeaderRowCellThree().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellThree().Weight = 0.2368992140793199R
-        GetHeaderRowCellSix().CanGrow = False
-        GetHeaderRowCellSix().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370973), CallerVerifier.GetString2(-1144179510))})
-        GetHeaderRowCellSix().Dpi = 254.0!
-        GetHeaderRowCellSix().Name = CallerVerifier.GetString2(-1144177814)
-        GetHeaderRowCellSix().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellSix().Text = CallerVerifier.GetString2(-1144177814)
-        GetHeaderRowCellSix().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellSix().Weight = 0.14038487739451844R
-        GetHeaderRowCellSeven().CanGrow = False
-        GetHeaderRowCellSeven().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371072), CallerVerifier.GetString2(-1144179510))})
-        GetHeaderRowCellSeven().Dpi = 254.0!
-        GetHeaderRowCellSeven().Name = CallerVerifier.GetString2(-1144177747)
-        GetHeaderRowCellSeven().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellSeven().Text = CallerVerifier.GetString2(-1144177747)
-        GetHeaderRowCellSeven().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellSeven().Weight = 0.16260362561992722R
-        GetHeaderRowCellEight().CanGrow = False
-        GetHeaderRowCellEight().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370639), CallerVerifier.GetString2(-1144376801))})
-        GetHeaderRowCellEight().Dpi = 254.0!
-        GetHeaderRowCellEight().Name = CallerVerifier.GetString2(-1144177834)
-        GetHeaderRowCellEight().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellEight().Text = CallerVerifier.GetString2(-1144177834)
-        GetHeaderRowCellEight().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetHeaderRowCellEight().Weight = 0.09468043625727032R
-        GetHeaderRowCellNine().CanGrow = False
-        GetHeaderRowCellNine().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370722), CallerVerifier.GetString2(-1144179510))})
-        GetHeaderRowCellNine().Dpi = 254.0!
-        GetHeaderRowCellNine().Name = CallerVerifier.GetString2(-1144192656)
-        GetHeaderRowCellNine().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellNine().Text = CallerVerifier.GetString2(-1144192656)
-        GetHeaderRowCellNine().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellNine().Weight = 0.1780399738571209R
+        XRTableCell75.Summary = XrSummary8
+        XRTableCell75.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRTableCell75.Weight = 0.1039919797114225R
+        XRTableCell76.CanGrow = False
+        XRTableCell76.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371131))})
+        XRTableCell76.Dpi = 254.0!
+        XRTableCell76.Name = CallerVerifier.GetString2(-1144178212)
+        XRTableCell76.StylePriority.UseTextAlignment = False
+        XRTableCell76.Text = CallerVerifier.GetString2(-1144178212)
+        XRTableCell76.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRTableCell76.Weight = 0.21432603401642578R
+        XRTableCell77.CanGrow = False
+        XRTableCell77.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371192))})
+        XRTableCell77.Dpi = 254.0!
+        XRTableCell77.Name = CallerVerifier.GetString2(-1144192269)
+        XRTableCell77.Text = CallerVerifier.GetString2(-1144192269)
+        XRTableCell77.Weight = 0.9954226588528614R
+        HeaderRowCellFive.CanGrow = False
+        HeaderRowCellFive.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371215))})
+        HeaderRowCellFive.Dpi = 254.0!
+        HeaderRowCellFive.Name = CallerVerifier.GetString2(-1144192630)
+        HeaderRowCellFive.StylePriority.UseTextAlignment = False
+        HeaderRowCellFive.Text = CallerVerifier.GetString2(-1144192630)
+        HeaderRowCellFive.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        HeaderRowCellFive.Weight = 0.12330180398508495R
+        HeaderRowCellFour.CanGrow = False
+        HeaderRowCellFour.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371802), CallerVerifier.GetString2(-1144795367))})
+        HeaderRowCellFour.Dpi = 254.0!
+        HeaderRowCellFour.Name = CallerVerifier.GetString2(-1144178307)
+        HeaderRowCellFour.StylePriority.UseTextAlignment = False
+        HeaderRowCellFour.Text = CallerVerifier.GetString2(-1144178307)
+        HeaderRowCellFour.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellFour.Weight = 0.17961908466483578R
+        HeaderRowCellOne.CanGrow = False
+        HeaderRowCellOne.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371821), CallerVerifier.GetString2(-1144795367))})
+        HeaderRowCellOne.Dpi = 254.0!
+        HeaderRowCellOne.Name = CallerVerifier.GetString2(-1144178327)
+        HeaderRowCellOne.StylePriority.UseTextAlignment = False
+        HeaderRowCellOne.Text = CallerVerifier.GetString2(-1144178327)
+        HeaderRowCellOne.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellOne.Weight = 0.1997457230538337R
+        HeaderRowCellThree.CanGrow = False
+        HeaderRowCellThree.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370842), CallerVerifier.GetString2(-1144795367))})
+        HeaderRowCellThree.Dpi = 254.0!
+        HeaderRowCellThree.Name = CallerVerifier.GetString2(-1144178641)
+        HeaderRowCellThree.StylePriority.UseTextAlignment = False
+        HeaderRowCellThree.Text = CallerVerifier.GetString2(-1144178641)
+        HeaderRowCellThree.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellThree.Weight = 0.2368992140793199R
+        HeaderRowCellSix.CanGrow = False
+        HeaderRowCellSix.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370973), CallerVerifier.GetString2(-1144179510))})
+        HeaderRowCellSix.Dpi = 254.0!
+        HeaderRowCellSix.Name = CallerVerifier.GetString2(-1144177814)
+        HeaderRowCellSix.StylePriority.UseTextAlignment = False
+        HeaderRowCellSix.Text = CallerVerifier.GetString2(-1144177814)
+        HeaderRowCellSix.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellSix.Weight = 0.14038487739451844R
+        HeaderRowCellSeven.CanGrow = False
+        HeaderRowCellSeven.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371072), CallerVerifier.GetString2(-1144179510))})
+        HeaderRowCellSeven.Dpi = 254.0!
+        HeaderRowCellSeven.Name = CallerVerifier.GetString2(-1144177747)
+        HeaderRowCellSeven.StylePriority.UseTextAlignment = False
+        HeaderRowCellSeven.Text = CallerVerifier.GetString2(-1144177747)
+        HeaderRowCellSeven.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellSeven.Weight = 0.16260362561992722R
+        HeaderRowCellEight.CanGrow = False
+        HeaderRowCellEight.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370639), CallerVerifier.GetString2(-1144376801))})
+        HeaderRowCellEight.Dpi = 254.0!
+        HeaderRowCellEight.Name = CallerVerifier.GetString2(-1144177834)
+        HeaderRowCellEight.StylePriority.UseTextAlignment = False
+        HeaderRowCellEight.Text = CallerVerifier.GetString2(-1144177834)
+        HeaderRowCellEight.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        HeaderRowCellEight.Weight = 0.09468043625727032R
+        HeaderRowCellNine.CanGrow = False
+        HeaderRowCellNine.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370722), CallerVerifier.GetString2(-1144179510))})
+        HeaderRowCellNine.Dpi = 254.0!
+        HeaderRowCellNine.Name = CallerVerifier.GetString2(-1144192656)
+        HeaderRowCellNine.StylePriority.UseTextAlignment = False
+        HeaderRowCellNine.Text = CallerVerifier.GetString2(-1144192656)
+        HeaderRowCellNine.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellNine.Weight = 0.1780399738571209R
         GetHeaderRowCellFifteen().CanGrow = False
         GetHeaderRowCellFifteen().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370319), CallerVerifier.GetString2(-1144179510))})
         GetHeaderRowCellFifteen().Dpi = 254.0!
@@ -987,103 +987,103 @@ Partial Public NotInheritable Class BandedReport2
         GetHeaderRowCellFifteen().Text = CallerVerifier.GetString2(-1144178569)
         GetHeaderRowCellFifteen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         GetHeaderRowCellFifteen().Weight = 0.23636603200546677R
-        GetNestedGroupHeader().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetHeaderTopRule(), GetXRTable80()})
-        GetNestedGroupHeader().Dpi = 254.0!
-        GetNestedGroupHeader().HeightF = 125.5414!
-        GetNestedGroupHeader().Name = CallerVerifier.GetString2(-1144783029)
-        GetHeaderTopRule().Dpi = 254.0!
-        GetHeaderTopRule().LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
-        GetHeaderTopRule().LineWidth = 3.0!
-        GetHeaderTopRule().LocationFloat = New DevExpress.Utils.PointFloat(0!, 10.58333!)
-        GetHeaderTopRule().Name = CallerVerifier.GetString2(-1144192784)
-        GetHeaderTopRule().SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
-        GetXRTable80().AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
-        GetXRTable80().BackColor = System.Drawing.Color.Transparent
-        GetXRTable80().BorderColor = System.Drawing.Color.Gray
-        GetXRTable80().Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+        NestedGroupHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {HeaderTopRule, XRTable80})
+        NestedGroupHeader.Dpi = 254.0!
+        NestedGroupHeader.HeightF = 125.5414!
+        NestedGroupHeader.Name = CallerVerifier.GetString2(-1144783029)
+        HeaderTopRule.Dpi = 254.0!
+        HeaderTopRule.LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
+        HeaderTopRule.LineWidth = 3.0!
+        HeaderTopRule.LocationFloat = New DevExpress.Utils.PointFloat(0!, 10.58333!)
+        HeaderTopRule.Name = CallerVerifier.GetString2(-1144192784)
+        HeaderTopRule.SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
+        XRTable80.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
+        XRTable80.BackColor = System.Drawing.Color.Transparent
+        XRTable80.BorderColor = System.Drawing.Color.Gray
+        XRTable80.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
             Or DevExpress.XtraPrinting.BorderSide.Right), DevExpress.XtraPrinting.BorderSide)
-        GetXRTable80().Dpi = 254.0!
-        GetXRTable80().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
-        GetXRTable80().LocationFloat = New DevExpress.Utils.PointFloat(59.11489!, 24.99993!)
-        GetXRTable80().Name = CallerVerifier.GetString2(-1144192710)
-        GetXRTable80().Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {GetXRTableRow81()})
-        GetXRTable80().SizeF = New System.Drawing.SizeF(2729.594!, 97.89567!)
-        GetXRTable80().StylePriority.UseBackColor = False
-        GetXRTable80().StylePriority.UseBorderColor = False
-        GetXRTable80().StylePriority.UseBorders = False
-        GetXRTable80().StylePriority.UseFont = False
-        GetXRTable80().StylePriority.UseTextAlignment = False
-        GetXRTable80().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        GetXRTableRow81().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {GetXRTableCell82(), GetXRTableCell83(), GetXRTableCell84(), GetHeaderRowCellTen(), GetXRTableCell85(), GetHeaderRowCellTwo(), GetHeaderRowCellThirteen(), GetHeaderRowCellEleven(), GetHeaderRowCellTwelve(), GetHeaderRowCellSixteen(), GetHeaderRowCellFourteen(), GetHeaderValueCell()})
-        GetXRTableRow81().Dpi = 254.0!
-        GetXRTableRow81().Name = CallerVerifier.GetString2(-1144178681)
-        GetXRTableRow81().Weight = 1.0R
-        GetXRTableCell82().CanGrow = False
-        GetXRTableCell82().Dpi = 254.0!
-        GetXRTableCell82().Name = CallerVerifier.GetString2(-1144192743)
-        GetXRTableCell82().StylePriority.UseTextAlignment = False
-        GetXRTableCell82().Text = CallerVerifier.GetString2(-1144376843)
-        GetXRTableCell82().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetXRTableCell82().Weight = 0.10892779962988045R
-        GetXRTableCell83().CanGrow = False
-        GetXRTableCell83().Dpi = 254.0!
-        GetXRTableCell83().Name = CallerVerifier.GetString2(-1144178667)
-        GetXRTableCell83().StylePriority.UseTextAlignment = False
-        GetXRTableCell83().Text = CallerVerifier.GetString2(-1144246835)
-        GetXRTableCell83().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetXRTableCell83().Weight = 0.2244995803838031R
-        GetXRTableCell84().CanGrow = False
-        GetXRTableCell84().Dpi = 254.0!
-        GetXRTableCell84().Name = CallerVerifier.GetString2(-1144192274)
-        GetXRTableCell84().StylePriority.UseTextAlignment = False
-        GetXRTableCell84().Text = CallerVerifier.GetString2(-1144246832)
-        GetXRTableCell84().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetXRTableCell84().Weight = 1.0426680532420463R
-        GetHeaderRowCellTen().CanGrow = False
-        GetHeaderRowCellTen().Dpi = 254.0!
-        GetHeaderRowCellTen().Name = CallerVerifier.GetString2(-1144177743)
-        GetHeaderRowCellTen().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellTen().Text = CallerVerifier.GetString2(-1144212449)
-        GetHeaderRowCellTen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellTen().Weight = 0.1291533608961022R
-        GetXRTableCell85().CanGrow = False
-        GetXRTableCell85().Dpi = 254.0!
-        GetXRTableCell85().Name = CallerVerifier.GetString2(-1144178225)
-        GetXRTableCell85().StylePriority.UseTextAlignment = False
-        GetXRTableCell85().Text = CallerVerifier.GetString2(-1144234618)
-        GetXRTableCell85().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetXRTableCell85().Weight = 0.18814508158450513R
-        GetHeaderRowCellTwo().CanGrow = False
-        GetHeaderRowCellTwo().Dpi = 254.0!
-        GetHeaderRowCellTwo().Name = CallerVerifier.GetString2(-1144178300)
-        GetHeaderRowCellTwo().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellTwo().Text = CallerVerifier.GetString2(-1144234542)
-        GetHeaderRowCellTwo().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellTwo().Weight = 0.20922618480279187R
-        GetHeaderRowCellThirteen().CanGrow = False
-        GetHeaderRowCellThirteen().Dpi = 254.0!
-        GetHeaderRowCellThirteen().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
-        GetHeaderRowCellThirteen().Multiline = True
-        GetHeaderRowCellThirteen().Name = CallerVerifier.GetString2(-1144192560)
-        GetHeaderRowCellThirteen().StylePriority.UseFont = False
-        GetHeaderRowCellThirteen().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellThirteen().Text = CallerVerifier.GetString2(-1143394979)
-        GetHeaderRowCellThirteen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellThirteen().Weight = 0.24814309900574272R
-        GetHeaderRowCellEleven().CanGrow = False
-        GetHeaderRowCellEleven().Dpi = 254.0!
-        GetHeaderRowCellEleven().Name = CallerVerifier.GetString2(-1144177501)
-        GetHeaderRowCellEleven().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellEleven().Text = CallerVerifier.GetString2(-1142278233)
-        GetHeaderRowCellEleven().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellEleven().Weight = 0.14704765788404592R
-        GetHeaderRowCellTwelve().CanGrow = False
-        GetHeaderRowCellTwelve().Dpi = 254.0!
-        GetHeaderRowCellTwelve().Name = CallerVerifier.GetString2(-1144192700)
-        GetHeaderRowCellTwelve().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellTwelve().Text = CallerVerifier.GetString2(-1143361819)
-        GetHeaderRowCellTwelve().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellTwelve().Weight = 0.1703217561925144R
+        XRTable80.Dpi = 254.0!
+        XRTable80.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
+        XRTable80.LocationFloat = New DevExpress.Utils.PointFloat(59.11489!, 24.99993!)
+        XRTable80.Name = CallerVerifier.GetString2(-1144192710)
+        XRTable80.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {XRTableRow81})
+        XRTable80.SizeF = New System.Drawing.SizeF(2729.594!, 97.89567!)
+        XRTable80.StylePriority.UseBackColor = False
+        XRTable80.StylePriority.UseBorderColor = False
+        XRTable80.StylePriority.UseBorders = False
+        XRTable80.StylePriority.UseFont = False
+        XRTable80.StylePriority.UseTextAlignment = False
+        XRTable80.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        XRTableRow81.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell82, XRTableCell83, XRTableCell84, HeaderRowCellTen, XRTableCell85, HeaderRowCellTwo, HeaderRowCellThirteen, HeaderRowCellEleven, HeaderRowCellTwelve, GetHeaderRowCellSixteen(), HeaderRowCellFourteen, HeaderValueCell})
+        XRTableRow81.Dpi = 254.0!
+        XRTableRow81.Name = CallerVerifier.GetString2(-1144178681)
+        XRTableRow81.Weight = 1.0R
+        XRTableCell82.CanGrow = False
+        XRTableCell82.Dpi = 254.0!
+        XRTableCell82.Name = CallerVerifier.GetString2(-1144192743)
+        XRTableCell82.StylePriority.UseTextAlignment = False
+        XRTableCell82.Text = CallerVerifier.GetString2(-1144376843)
+        XRTableCell82.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        XRTableCell82.Weight = 0.10892779962988045R
+        XRTableCell83.CanGrow = False
+        XRTableCell83.Dpi = 254.0!
+        XRTableCell83.Name = CallerVerifier.GetString2(-1144178667)
+        XRTableCell83.StylePriority.UseTextAlignment = False
+        XRTableCell83.Text = CallerVerifier.GetString2(-1144246835)
+        XRTableCell83.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        XRTableCell83.Weight = 0.2244995803838031R
+        XRTableCell84.CanGrow = False
+        XRTableCell84.Dpi = 254.0!
+        XRTableCell84.Name = CallerVerifier.GetString2(-1144192274)
+        XRTableCell84.StylePriority.UseTextAlignment = False
+        XRTableCell84.Text = CallerVerifier.GetString2(-1144246832)
+        XRTableCell84.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        XRTableCell84.Weight = 1.0426680532420463R
+        HeaderRowCellTen.CanGrow = False
+        HeaderRowCellTen.Dpi = 254.0!
+        HeaderRowCellTen.Name = CallerVerifier.GetString2(-1144177743)
+        HeaderRowCellTen.StylePriority.UseTextAlignment = False
+        HeaderRowCellTen.Text = CallerVerifier.GetString2(-1144212449)
+        HeaderRowCellTen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellTen.Weight = 0.1291533608961022R
+        XRTableCell85.CanGrow = False
+        XRTableCell85.Dpi = 254.0!
+        XRTableCell85.Name = CallerVerifier.GetString2(-1144178225)
+        XRTableCell85.StylePriority.UseTextAlignment = False
+        XRTableCell85.Text = CallerVerifier.GetString2(-1144234618)
+        XRTableCell85.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        XRTableCell85.Weight = 0.18814508158450513R
+        HeaderRowCellTwo.CanGrow = False
+        HeaderRowCellTwo.Dpi = 254.0!
+        HeaderRowCellTwo.Name = CallerVerifier.GetString2(-1144178300)
+        HeaderRowCellTwo.StylePriority.UseTextAlignment = False
+        HeaderRowCellTwo.Text = CallerVerifier.GetString2(-1144234542)
+        HeaderRowCellTwo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellTwo.Weight = 0.20922618480279187R
+        HeaderRowCellThirteen.CanGrow = False
+        HeaderRowCellThirteen.Dpi = 254.0!
+        HeaderRowCellThirteen.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
+        HeaderRowCellThirteen.Multiline = True
+        HeaderRowCellThirteen.Name = CallerVerifier.GetString2(-1144192560)
+        HeaderRowCellThirteen.StylePriority.UseFont = False
+        HeaderRowCellThirteen.StylePriority.UseTextAlignment = False
+        HeaderRowCellThirteen.Text = CallerVerifier.GetString2(-1143394979)
+        HeaderRowCellThirteen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellThirteen.Weight = 0.24814309900574272R
+        HeaderRowCellEleven.CanGrow = False
+        HeaderRowCellEleven.Dpi = 254.0!
+        HeaderRowCellEleven.Name = CallerVerifier.GetString2(-1144177501)
+        HeaderRowCellEleven.StylePriority.UseTextAlignment = False
+        HeaderRowCellEleven.Text = CallerVerifier.GetString2(-1142278233)
+        HeaderRowCellEleven.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellEleven.Weight = 0.14704765788404592R
+        HeaderRowCellTwelve.CanGrow = False
+        HeaderRowCellTwelve.Dpi = 254.0!
+        HeaderRowCellTwelve.Name = CallerVerifier.GetString2(-1144192700)
+        HeaderRowCellTwelve.StylePriority.UseTextAlignment = False
+        HeaderRowCellTwelve.Text = CallerVerifier.GetString2(-1143361819)
+        HeaderRowCellTwelve.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellTwelve.Weight = 0.1703217561925144R
         GetHeaderRowCellSixteen().CanGrow = False
         GetHeaderRowCellSixteen().Dpi = 254.0!
         GetHeaderRowCellSixteen().Name = CallerVerifier.GetString2(-1144192610)
@@ -1091,191 +1091,191 @@ Partial Public NotInheritable Class BandedReport2
         GetHeaderRowCellSixteen().Text = CallerVerifier.GetString2(-1144211970)
         GetHeaderRowCellSixteen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         GetHeaderRowCellSixteen().Weight = 0.0991739664468318R
-        GetHeaderRowCellFourteen().CanGrow = False
-        GetHeaderRowCellFourteen().Dpi = 254.0!
-        GetHeaderRowCellFourteen().Name = CallerVerifier.GetString2(-1144177906)
-        GetHeaderRowCellFourteen().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellFourteen().Text = CallerVerifier.GetString2(-1144212019)
-        GetHeaderRowCellFourteen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellFourteen().Weight = 0.1864899633707845R
-        GetHeaderValueCell().CanGrow = False
-        GetHeaderValueCell().Dpi = 254.0!
-        GetHeaderValueCell().Name = CallerVerifier.GetString2(-1144178249)
-        GetHeaderValueCell().StylePriority.UseTextAlignment = False
-        GetHeaderValueCell().Text = CallerVerifier.GetString2(-1144031158)
-        GetHeaderValueCell().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderValueCell().Weight = 0.24758471890771616R
-        GetNestedGroupFooter().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetHeaderNoteLabel(), GetHeaderSideRule(), GetHeaderCaptionLabel(), GetHeaderFooterLabel(), GetHeaderFooterNoteLabel(), GetHeaderBottomRule()})
-        GetNestedGroupFooter().Dpi = 254.0!
-        GetNestedGroupFooter().HeightF = 137.5833!
-        GetNestedGroupFooter().Name = CallerVerifier.GetString2(-1144376385)
-        GetHeaderNoteLabel().Dpi = 254.0!
-        GetHeaderNoteLabel().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
-        GetHeaderNoteLabel().LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 24.99993!)
-        GetHeaderNoteLabel().Name = CallerVerifier.GetString2(-1144799224)
-        GetHeaderNoteLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetHeaderNoteLabel().SizeF = New System.Drawing.SizeF(349.25!, 62.31249!)
-        GetHeaderNoteLabel().StylePriority.UseFont = False
-        GetHeaderNoteLabel().Text = CallerVerifier.GetString2(-1142277853)
-        GetHeaderSideRule().Dpi = 254.0!
-        GetHeaderSideRule().LineWidth = 3.0!
-        GetHeaderSideRule().LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 9.124928!)
-        GetHeaderSideRule().Name = CallerVerifier.GetString2(-1144796428)
-        GetHeaderSideRule().SizeF = New System.Drawing.SizeF(1058.929!, 5.291667!)
-        GetHeaderCaptionLabel().BackColor = System.Drawing.Color.LightGray
-        GetHeaderCaptionLabel().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetHeaderCaptionLabel().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370319))})
-        GetHeaderCaptionLabel().Dpi = 254.0!
-        GetHeaderCaptionLabel().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 11.0!)
-        GetHeaderCaptionLabel().LocationFloat = New DevExpress.Utils.PointFloat(2543.966!, 24.99993!)
-        GetHeaderCaptionLabel().Name = CallerVerifier.GetString2(-1144799176)
-        GetHeaderCaptionLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetHeaderCaptionLabel().SizeF = New System.Drawing.SizeF(235.8984!, 62.31249!)
-        GetHeaderCaptionLabel().StylePriority.UseBackColor = False
-        GetHeaderCaptionLabel().StylePriority.UseBorders = False
-        GetHeaderCaptionLabel().StylePriority.UseFont = False
-        GetHeaderCaptionLabel().StylePriority.UseTextAlignment = False
+        HeaderRowCellFourteen.CanGrow = False
+        HeaderRowCellFourteen.Dpi = 254.0!
+        HeaderRowCellFourteen.Name = CallerVerifier.GetString2(-1144177906)
+        HeaderRowCellFourteen.StylePriority.UseTextAlignment = False
+        HeaderRowCellFourteen.Text = CallerVerifier.GetString2(-1144212019)
+        HeaderRowCellFourteen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellFourteen.Weight = 0.1864899633707845R
+        HeaderValueCell.CanGrow = False
+        HeaderValueCell.Dpi = 254.0!
+        HeaderValueCell.Name = CallerVerifier.GetString2(-1144178249)
+        HeaderValueCell.StylePriority.UseTextAlignment = False
+        HeaderValueCell.Text = CallerVerifier.GetString2(-1144031158)
+        HeaderValueCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderValueCell.Weight = 0.24758471890771616R
+        NestedGroupFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {HeaderNoteLabel, HeaderSideRule, HeaderCaptionLabel, HeaderFooterLabel, HeaderFooterNoteLabel, HeaderBottomRule})
+        NestedGroupFooter.Dpi = 254.0!
+        NestedGroupFooter.HeightF = 137.5833!
+        NestedGroupFooter.Name = CallerVerifier.GetString2(-1144376385)
+        HeaderNoteLabel.Dpi = 254.0!
+        HeaderNoteLabel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
+        HeaderNoteLabel.LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 24.99993!)
+        HeaderNoteLabel.Name = CallerVerifier.GetString2(-1144799224)
+        HeaderNoteLabel.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        HeaderNoteLabel.SizeF = New System.Drawing.SizeF(349.25!, 62.31249!)
+        HeaderNoteLabel.StylePriority.UseFont = False
+        HeaderNoteLabel.Text = CallerVerifier.GetString2(-1142277853)
+        HeaderSideRule.Dpi = 254.0!
+        HeaderSideRule.LineWidth = 3.0!
+        HeaderSideRule.LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 9.124928!)
+        HeaderSideRule.Name = CallerVerifier.GetString2(-1144796428)
+        HeaderSideRule.SizeF = New System.Drawing.SizeF(1058.929!, 5.291667!)
+        HeaderCaptionLabel.BackColor = System.Drawing.Color.LightGray
+        HeaderCaptionLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
+        HeaderCaptionLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370319))})
+        HeaderCaptionLabel.Dpi = 254.0!
+        HeaderCaptionLabel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 11.0!)
+        HeaderCaptionLabel.LocationFloat = New DevExpress.Utils.PointFloat(2543.966!, 24.99993!)
+        HeaderCaptionLabel.Name = CallerVerifier.GetString2(-1144799176)
+        HeaderCaptionLabel.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        HeaderCaptionLabel.SizeF = New System.Drawing.SizeF(235.8984!, 62.31249!)
+        HeaderCaptionLabel.StylePriority.UseBackColor = False
+        HeaderCaptionLabel.StylePriority.UseBorders = False
+        HeaderCaptionLabel.StylePriority.UseFont = False
+        HeaderCaptionLabel.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary10.IgnoreNullValues = True
         XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetHeaderCaptionLabel().Summary = XrSummary10
-        GetHeaderCaptionLabel().Text = CallerVerifier.GetString2(-1144799176)
-        GetHeaderCaptionLabel().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderFooterLabel().BackColor = System.Drawing.Color.LightGray
-        GetHeaderFooterLabel().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetHeaderFooterLabel().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370722))})
-        GetHeaderFooterLabel().Dpi = 254.0!
-        GetHeaderFooterLabel().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 11.0!)
-        GetHeaderFooterLabel().LocationFloat = New DevExpress.Utils.PointFloat(2366.276!, 24.99993!)
-        GetHeaderFooterLabel().Name = CallerVerifier.GetString2(-1144799208)
-        GetHeaderFooterLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetHeaderFooterLabel().SizeF = New System.Drawing.SizeF(177.6902!, 62.31249!)
-        GetHeaderFooterLabel().StylePriority.UseBackColor = False
-        GetHeaderFooterLabel().StylePriority.UseBorders = False
-        GetHeaderFooterLabel().StylePriority.UseFont = False
-        GetHeaderFooterLabel().StylePriority.UseTextAlignment = False
+        HeaderCaptionLabel.Summary = XrSummary10
+        HeaderCaptionLabel.Text = CallerVerifier.GetString2(-1144799176)
+        HeaderCaptionLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderFooterLabel.BackColor = System.Drawing.Color.LightGray
+        HeaderFooterLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
+        HeaderFooterLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370722))})
+        HeaderFooterLabel.Dpi = 254.0!
+        HeaderFooterLabel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 11.0!)
+        HeaderFooterLabel.LocationFloat = New DevExpress.Utils.PointFloat(2366.276!, 24.99993!)
+        HeaderFooterLabel.Name = CallerVerifier.GetString2(-1144799208)
+        HeaderFooterLabel.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        HeaderFooterLabel.SizeF = New System.Drawing.SizeF(177.6902!, 62.31249!)
+        HeaderFooterLabel.StylePriority.UseBackColor = False
+        HeaderFooterLabel.StylePriority.UseBorders = False
+        HeaderFooterLabel.StylePriority.UseFont = False
+        HeaderFooterLabel.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary11.IgnoreNullValues = True
         XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetHeaderFooterLabel().Summary = XrSummary11
-        GetHeaderFooterLabel().Text = CallerVerifier.GetString2(-1144799208)
-        GetHeaderFooterLabel().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderFooterNoteLabel().BackColor = System.Drawing.Color.LightGray
-        GetHeaderFooterNoteLabel().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetHeaderFooterNoteLabel().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371072))})
-        GetHeaderFooterNoteLabel().Dpi = 254.0!
-        GetHeaderFooterNoteLabel().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 11.0!)
-        GetHeaderFooterNoteLabel().LocationFloat = New DevExpress.Utils.PointFloat(2111.613!, 24.99993!)
-        GetHeaderFooterNoteLabel().Name = CallerVerifier.GetString2(-1144799192)
-        GetHeaderFooterNoteLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetHeaderFooterNoteLabel().SizeF = New System.Drawing.SizeF(183.2915!, 62.31249!)
-        GetHeaderFooterNoteLabel().StylePriority.UseBackColor = False
-        GetHeaderFooterNoteLabel().StylePriority.UseBorders = False
-        GetHeaderFooterNoteLabel().StylePriority.UseFont = False
-        GetHeaderFooterNoteLabel().StylePriority.UseTextAlignment = False
+        HeaderFooterLabel.Summary = XrSummary11
+        HeaderFooterLabel.Text = CallerVerifier.GetString2(-1144799208)
+        HeaderFooterLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderFooterNoteLabel.BackColor = System.Drawing.Color.LightGray
+        HeaderFooterNoteLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
+        HeaderFooterNoteLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142371072))})
+        HeaderFooterNoteLabel.Dpi = 254.0!
+        HeaderFooterNoteLabel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 11.0!)
+        HeaderFooterNoteLabel.LocationFloat = New DevExpress.Utils.PointFloat(2111.613!, 24.99993!)
+        HeaderFooterNoteLabel.Name = CallerVerifier.GetString2(-1144799192)
+        HeaderFooterNoteLabel.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        HeaderFooterNoteLabel.SizeF = New System.Drawing.SizeF(183.2915!, 62.31249!)
+        HeaderFooterNoteLabel.StylePriority.UseBackColor = False
+        HeaderFooterNoteLabel.StylePriority.UseBorders = False
+        HeaderFooterNoteLabel.StylePriority.UseFont = False
+        HeaderFooterNoteLabel.StylePriority.UseTextAlignment = False
         XrSummary12.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary12.IgnoreNullValues = True
         XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        GetHeaderFooterNoteLabel().Summary = XrSummary12
-        GetHeaderFooterNoteLabel().Text = CallerVerifier.GetString2(-1144799192)
-        GetHeaderFooterNoteLabel().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderBottomRule().Dpi = 254.0!
-        GetHeaderBottomRule().LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
-        GetHeaderBottomRule().LineWidth = 3.0!
-        GetHeaderBottomRule().LocationFloat = New DevExpress.Utils.PointFloat(0!, 107.2917!)
-        GetHeaderBottomRule().Name = CallerVerifier.GetString2(-1144180463)
-        GetHeaderBottomRule().SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
-        GetGroupHeaderBand28().Dpi = 254.0!
-        GetGroupHeaderBand28().HeightF = 0.0!
-        GetGroupHeaderBand28().Name = CallerVerifier.GetString2(-1142279586)
-        GetGroupFooterBand29().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRLabel36(), GetXRLabel37(), GetXRLabel38(), GetXRLabel39(), GetXRLine40()})
-        GetGroupFooterBand29().Dpi = 254.0!
-        GetGroupFooterBand29().HeightF = 137.5833!
-        GetGroupFooterBand29().Name = CallerVerifier.GetString2(-1142277054)
-        GetXRLabel36().BackColor = System.Drawing.Color.LightGray
-        GetXRLabel36().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel36().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142276264))})
-        GetXRLabel36().Dpi = 254.0!
-        GetXRLabel36().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetXRLabel36().LocationFloat = New DevExpress.Utils.PointFloat(1496.945!, 50.27083!)
-        GetXRLabel36().Name = CallerVerifier.GetString2(-1144192919)
-        GetXRLabel36().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel36().SizeF = New System.Drawing.SizeF(309.4257!, 62.31249!)
-        GetXRLabel36().StylePriority.UseBackColor = False
-        GetXRLabel36().StylePriority.UseBorders = False
-        GetXRLabel36().StylePriority.UseFont = False
-        GetXRLabel36().StylePriority.UseTextAlignment = False
+        HeaderFooterNoteLabel.Summary = XrSummary12
+        HeaderFooterNoteLabel.Text = CallerVerifier.GetString2(-1144799192)
+        HeaderFooterNoteLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderBottomRule.Dpi = 254.0!
+        HeaderBottomRule.LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
+        HeaderBottomRule.LineWidth = 3.0!
+        HeaderBottomRule.LocationFloat = New DevExpress.Utils.PointFloat(0!, 107.2917!)
+        HeaderBottomRule.Name = CallerVerifier.GetString2(-1144180463)
+        HeaderBottomRule.SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
+        GroupHeaderBand28.Dpi = 254.0!
+        GroupHeaderBand28.HeightF = 0.0!
+        GroupHeaderBand28.Name = CallerVerifier.GetString2(-1142279586)
+        GroupFooterBand29.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel36, XRLabel37, XRLabel38, XRLabel39, XRLine40})
+        GroupFooterBand29.Dpi = 254.0!
+        GroupFooterBand29.HeightF = 137.5833!
+        GroupFooterBand29.Name = CallerVerifier.GetString2(-1142277054)
+        XRLabel36.BackColor = System.Drawing.Color.LightGray
+        XRLabel36.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel36.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142276264))})
+        XRLabel36.Dpi = 254.0!
+        XRLabel36.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        XRLabel36.LocationFloat = New DevExpress.Utils.PointFloat(1496.945!, 50.27083!)
+        XRLabel36.Name = CallerVerifier.GetString2(-1144192919)
+        XRLabel36.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel36.SizeF = New System.Drawing.SizeF(309.4257!, 62.31249!)
+        XRLabel36.StylePriority.UseBackColor = False
+        XRLabel36.StylePriority.UseBorders = False
+        XRLabel36.StylePriority.UseFont = False
+        XRLabel36.StylePriority.UseTextAlignment = False
         XrSummary13.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary13.IgnoreNullValues = True
         XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
-        GetXRLabel36().Summary = XrSummary13
-        GetXRLabel36().Text = CallerVerifier.GetString2(-1144192919)
-        GetXRLabel36().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRLabel37().BackColor = System.Drawing.Color.LightGray
-        GetXRLabel37().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel37().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142276513))})
-        GetXRLabel37().Dpi = 254.0!
-        GetXRLabel37().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetXRLabel37().LocationFloat = New DevExpress.Utils.PointFloat(1806.371!, 50.27083!)
-        GetXRLabel37().Name = CallerVerifier.GetString2(-1144192871)
-        GetXRLabel37().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel37().SizeF = New System.Drawing.SizeF(305.2421!, 62.31249!)
-        GetXRLabel37().StylePriority.UseBackColor = False
-        GetXRLabel37().StylePriority.UseBorders = False
-        GetXRLabel37().StylePriority.UseFont = False
-        GetXRLabel37().StylePriority.UseTextAlignment = False
+        XRLabel36.Summary = XrSummary13
+        XRLabel36.Text = CallerVerifier.GetString2(-1144192919)
+        XRLabel36.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRLabel37.BackColor = System.Drawing.Color.LightGray
+        XRLabel37.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel37.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142276513))})
+        XRLabel37.Dpi = 254.0!
+        XRLabel37.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        XRLabel37.LocationFloat = New DevExpress.Utils.PointFloat(1806.371!, 50.27083!)
+        XRLabel37.Name = CallerVerifier.GetString2(-1144192871)
+        XRLabel37.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel37.SizeF = New System.Drawing.SizeF(305.2421!, 62.31249!)
+        XRLabel37.StylePriority.UseBackColor = False
+        XRLabel37.StylePriority.UseBorders = False
+        XRLabel37.StylePriority.UseFont = False
+        XRLabel37.StylePriority.UseTextAlignment = False
         XrSummary14.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary14.IgnoreNullValues = True
         XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
-        GetXRLabel37().Summary = XrSummary14
-        GetXRLabel37().Text = CallerVerifier.GetString2(-1144192871)
-        GetXRLabel37().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRLabel38().Dpi = 254.0!
-        GetXRLabel38().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
-        GetXRLabel38().LocationFloat = New DevExpress.Utils.PointFloat(1146.342!, 50.27083!)
-        GetXRLabel38().Name = CallerVerifier.GetString2(-1144177655)
-        GetXRLabel38().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel38().SizeF = New System.Drawing.SizeF(301.625!, 62.31249!)
-        GetXRLabel38().StylePriority.UseFont = False
-        GetXRLabel38().Text = CallerVerifier.GetString2(-1144178944)
-        GetXRLabel39().BackColor = System.Drawing.Color.LightGray
-        GetXRLabel39().Borders = DevExpress.XtraPrinting.BorderSide.All
-        GetXRLabel39().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142276452))})
-        GetXRLabel39().Dpi = 254.0!
-        GetXRLabel39().Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetXRLabel39().LocationFloat = New DevExpress.Utils.PointFloat(2111.613!, 50.27083!)
-        GetXRLabel39().Name = CallerVerifier.GetString2(-1144192349)
-        GetXRLabel39().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel39().SizeF = New System.Drawing.SizeF(329.1667!, 62.31249!)
-        GetXRLabel39().StylePriority.UseBackColor = False
-        GetXRLabel39().StylePriority.UseBorders = False
-        GetXRLabel39().StylePriority.UseFont = False
-        GetXRLabel39().StylePriority.UseTextAlignment = False
+        XRLabel37.Summary = XrSummary14
+        XRLabel37.Text = CallerVerifier.GetString2(-1144192871)
+        XRLabel37.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRLabel38.Dpi = 254.0!
+        XRLabel38.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Bold)
+        XRLabel38.LocationFloat = New DevExpress.Utils.PointFloat(1146.342!, 50.27083!)
+        XRLabel38.Name = CallerVerifier.GetString2(-1144177655)
+        XRLabel38.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel38.SizeF = New System.Drawing.SizeF(301.625!, 62.31249!)
+        XRLabel38.StylePriority.UseFont = False
+        XRLabel38.Text = CallerVerifier.GetString2(-1144178944)
+        XRLabel39.BackColor = System.Drawing.Color.LightGray
+        XRLabel39.Borders = DevExpress.XtraPrinting.BorderSide.All
+        XRLabel39.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142276452))})
+        XRLabel39.Dpi = 254.0!
+        XRLabel39.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        XRLabel39.LocationFloat = New DevExpress.Utils.PointFloat(2111.613!, 50.27083!)
+        XRLabel39.Name = CallerVerifier.GetString2(-1144192349)
+        XRLabel39.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel39.SizeF = New System.Drawing.SizeF(329.1667!, 62.31249!)
+        XRLabel39.StylePriority.UseBackColor = False
+        XRLabel39.StylePriority.UseBorders = False
+        XRLabel39.StylePriority.UseFont = False
+        XRLabel39.StylePriority.UseTextAlignment = False
         XrSummary15.FormatString = CallerVerifier.GetString2(-1144179510)
         XrSummary15.IgnoreNullValues = True
         XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
-        GetXRLabel39().Summary = XrSummary15
-        GetXRLabel39().Text = CallerVerifier.GetString2(-1144192349)
-        GetXRLabel39().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetXRLine40().Dpi = 254.0!
-        GetXRLine40().LineWidth = 3.0!
-        GetXRLine40().LocationFloat = New DevExpress.Utils.PointFloat(1477.071!, 31.75!)
-        GetXRLine40().Name = CallerVerifier.GetString2(-1144177169)
-        GetXRLine40().SizeF = New System.Drawing.SizeF(963.7085!, 5.291664!)
-        GetPageFooterBand61().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {GetXRPageInfo62()})
-        GetPageFooterBand61().Dpi = 254.0!
-        GetPageFooterBand61().HeightF = 79.375!
-        GetPageFooterBand61().Name = CallerVerifier.GetString2(-1144178046)
-        GetXRPageInfo62().Dpi = 254.0!
-        GetXRPageInfo62().Format = CallerVerifier.GetString2(-1144178031)
-        GetXRPageInfo62().LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 14.47586!)
-        GetXRPageInfo62().Name = CallerVerifier.GetString2(-1144178098)
-        GetXRPageInfo62().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRPageInfo62().SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
-        GetXRPageInfo62().StylePriority.UseTextAlignment = False
-        GetXRPageInfo62().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        GetXRControlStyle65().Name = CallerVerifier.GetString2(-1144178084)
-        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {GetDetailBand1(), GetTopMarginBand2(), GetBottomMarginBand3(), GetReportHeaderBand4(), GetReportFooterBand5(), GetDetailReportBand6(), GetGroupHeaderBand28(), GetGroupFooterBand29(), GetPageFooterBand61()})
+        XRLabel39.Summary = XrSummary15
+        XRLabel39.Text = CallerVerifier.GetString2(-1144192349)
+        XRLabel39.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        XRLine40.Dpi = 254.0!
+        XRLine40.LineWidth = 3.0!
+        XRLine40.LocationFloat = New DevExpress.Utils.PointFloat(1477.071!, 31.75!)
+        XRLine40.Name = CallerVerifier.GetString2(-1144177169)
+        XRLine40.SizeF = New System.Drawing.SizeF(963.7085!, 5.291664!)
+        PageFooterBand61.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRPageInfo62})
+        PageFooterBand61.Dpi = 254.0!
+        PageFooterBand61.HeightF = 79.375!
+        PageFooterBand61.Name = CallerVerifier.GetString2(-1144178046)
+        XRPageInfo62.Dpi = 254.0!
+        XRPageInfo62.Format = CallerVerifier.GetString2(-1144178031)
+        XRPageInfo62.LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 14.47586!)
+        XRPageInfo62.Name = CallerVerifier.GetString2(-1144178098)
+        XRPageInfo62.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRPageInfo62.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
+        XRPageInfo62.StylePriority.UseTextAlignment = False
+        XRPageInfo62.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        XRControlStyle65.Name = CallerVerifier.GetString2(-1144178084)
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {DetailBand1, TopMarginBand2, BottomMarginBand3, ReportHeaderBand4, ReportFooterBand5, DetailReportBand6, GroupHeaderBand28, GroupFooterBand29, PageFooterBand61})
         Me.DataMember = CallerVerifier.GetString2(-1144242247)
         Me.DataSourceSchema = resources.GetString(CallerVerifier.GetString2(-1144177212))
         Me.DisplayName = CallerVerifier.GetString2(-1142276411)
@@ -1285,19 +1285,19 @@ Partial Public NotInheritable Class BandedReport2
         Me.PageHeight = 2101
         Me.PageWidth = 2969
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
-        Me.Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {GetParameter68(), GetParameter71()})
+        Me.Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {Parameter68, Parameter71})
         Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
         Me.RequestParameters = False
         Me.ScriptLanguage = DevExpress.XtraReports.ScriptLanguage.VisualBasic
         Me.SnapGridSize = 31.75!
-        Me.StyleSheet.AddRange(New DevExpress.XtraReports.UI.XRControlStyle() {GetXRControlStyle65()})
+        Me.StyleSheet.AddRange(New DevExpress.XtraReports.UI.XRControlStyle() {XRControlStyle65})
         Me.Version = CallerVerifier.GetString2(-1142289640)
-        CType(GetXRTable8(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetXRTable18(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetHeaderTable(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetItemTable(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetXRTable73(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetXRTable80(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(XRTable8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(XRTable18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(HeaderTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(ItemTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(XRTable73, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(XRTable80, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub

@@ -305,8 +305,8 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ResetEditValueOnChange(sender As Object, e As EventArgs)
         ' An empty edit value becomes 0 before the grid reloads, so ShowGridData always gets a
         ' number.
-        If GetEditValueItem().EditValue.ToString.Length = 0 Then
-            GetEditValueItem().EditValue = 0
+        If EditValueItem.EditValue.ToString.Length = 0 Then
+            EditValueItem.EditValue = 0
         End If
         ShowGridData()
     End Sub

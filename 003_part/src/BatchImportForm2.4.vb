@@ -162,7 +162,7 @@ Partial Public NotInheritable Class BatchImportForm2
                     ' The email, phone, name, remarks, reference, note and filter fields come from
                     ' getter methods, not from form fields. Their values are read the same way as
                     ' the text boxes.
-                    writer.WriteString(CStr(GetEmailEdit().EditValue))
+                    writer.WriteString(CStr(EmailEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563864))
-                    writer.WriteString(CStr(GetPhoneEdit().EditValue))
+                    writer.WriteString(CStr(PhoneEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563785))
-                    writer.WriteString(CStr(GetNameEdit().EditValue))
+                    writer.WriteString(CStr(NameEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -250,7 +250,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143512358))
-                    writer.WriteString(CStr(GetRemarksEdit().EditValue))
+                    writer.WriteString(CStr(RemarksEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563406))
-                    writer.WriteString(CStr(GetReferenceEdit().EditValue))
+                    writer.WriteString(CStr(ReferenceEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -353,13 +353,13 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563362))
-                    writer.WriteString(CStr(GetNoteEdit().EditValue))
+                    writer.WriteString(CStr(NoteEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143564250))
-                    writer.WriteString(CStr(GetFilterEdit().EditValue))
+                    writer.WriteString(CStr(FilterEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try

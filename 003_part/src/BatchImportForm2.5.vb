@@ -456,11 +456,11 @@ Partial Public NotInheritable Class BatchImportForm2
     End Sub
 
     Private Sub ClearGridSelection(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.GetItemsGridView().ClearSelection()
+        Me.ItemsGridView.ClearSelection()
     End Sub
 
     Private Sub SelectAllRows(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.GetItemsGridView().SelectAll()
+        Me.ItemsGridView.SelectAll()
     End Sub
 
     ''' <summary>

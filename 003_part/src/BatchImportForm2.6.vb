@@ -4,7 +4,7 @@ Partial Public NotInheritable Class BatchImportForm2
     Private Sub OnOpenRequested(sender As Object, e As EventArgs)
         ' Brings an open editor forward rather than opening a second.
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143569532)) Then
-            Dim tx As New ColumnBulkEditForm(GetItemsGridView(), GetListGridView())
+            Dim tx As New ColumnBulkEditForm(ItemsGridView, ListGridView)
             ' Owned, it stays above this window and closes with it.
             Me.AddOwnedForm(tx)
             tx.Show()

@@ -6,11 +6,11 @@ Partial Class BatchProcessForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub SaveBatchClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Not IsDate(GetStartDateEdit().EditValue) Then
+        If Not IsDate(StartDateEdit.EditValue) Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251103)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        If Not GridHelper.ValidateLookUpEdit(GetPrimaryChoice(), String.Empty, False, False) Then
+        If Not GridHelper.ValidateLookUpEdit(PrimaryChoice, String.Empty, False, False) Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144281064)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -96,18 +96,18 @@ Partial Class BatchProcessForm
         End Try
 
         _selectedIds.Clear()
-        GetProgressBar().Properties.Step = 1
-        GetProgressBar().Properties.PercentView = False
-        GetProgressBar().Properties.Maximum = documentsTable.Rows.Count
-        GetProgressBar().Properties.Minimum = 0
-        GetProgressBar().EditValue = 0
+        ProgressBar.Properties.Step = 1
+        ProgressBar.Properties.PercentView = False
+        ProgressBar.Properties.Maximum = documentsTable.Rows.Count
+        ProgressBar.Properties.Minimum = 0
+        ProgressBar.EditValue = 0
         internalId = 0
         extraFilter = String.Empty
 
         If DataAccess.IsDirty Then
-            If GetLoggingCheck().Checked Then
+            If LoggingCheck.Checked Then
                 Try
-                    docNumber = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143169228) & GetUserEdit().EditValue.ToString & CallerVerifier.GetString2(-1144100262))
+                    docNumber = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143169228) & UserEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262))
                 Catch
                 End Try
             End If
@@ -119,11 +119,11 @@ Partial Class BatchProcessForm
             sqlTrans = sqlConn.BeginTransaction
             sqlCmd.Connection = sqlConn
             sqlCmd.Transaction = sqlTrans
-            commandSql = CallerVerifier.GetString2(-1144355073) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+            commandSql = CallerVerifier.GetString2(-1144355073) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
             sqlCmd.CommandText = commandSql
             formId = CInt(sqlCmd.ExecuteScalar)
             If formId = 0 Then
-                formId = CInt(GetPrimaryChoice().EditValue)
+                formId = CInt(PrimaryChoice.EditValue)
             End If
             commandSql = CallerVerifier.GetString2(-1144355187) & formId.ToString & CallerVerifier.GetString2(-1144100262)
             sqlCmd.CommandText = commandSql
@@ -137,24 +137,24 @@ Partial Class BatchProcessForm
 
             For Each docRow As DataRow In documentsTable.Rows
                 Application.DoEvents()
-                GetProgressBar().PerformStep()
-                GetProgressBar().Update()
-                GetTitleLabel().Text = CStr(_currentIndex + 1)
-                GetTitleLabel().Refresh()
+                ProgressBar.PerformStep()
+                ProgressBar.Update()
+                TitleLabel.Text = CStr(_currentIndex + 1)
+                TitleLabel.Refresh()
 
                 commandSql = CallerVerifier.GetString2(-1143119680) & docRow(CallerVerifier.GetString2(-1143172903)) & CallerVerifier.GetString2(-1144101318)
                 sqlCmd.CommandText = commandSql
                 clientId = CInt(sqlCmd.ExecuteScalar)
-                If docRow(CallerVerifier.GetString2(-1143172903)) > 0 And clientId = 0 And GetCacheCheck().Checked Then
-                    If Not IsDate(GetEndDateEdit().EditValue) Then
+                If docRow(CallerVerifier.GetString2(-1143172903)) > 0 And clientId = 0 And CacheCheck.Checked Then
+                    If Not IsDate(EndDateEdit.EditValue) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End If
-                    If Not GridHelper.ValidateLookUpEdit(GetLanguageChoice(), String.Empty, False, False) Then
+                    If Not GridHelper.ValidateLookUpEdit(LanguageChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End If
-                    If Not GridHelper.ValidateLookUpEdit(GetRegionChoice(), String.Empty, False, False) Then
+                    If Not GridHelper.ValidateLookUpEdit(RegionChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End If
@@ -166,23 +166,23 @@ Partial Class BatchProcessForm
                         Exit Sub
                     End If
 
-                    If GetLoggingCheck().Checked Then
+                    If LoggingCheck.Checked Then
                         docNumber = docNumber + 1
                     End If
-                    valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(GetUserEdit().EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
+                    valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(UserEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1143172615)))
                     text2 = CStr(clientRow(CallerVerifier.GetString2(-1143172689)))
-                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
+                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1143119175)))
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1144168698)))
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1143119223)))
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
-                    text = CStr(GetLanguageChoice().EditValue)
+                    text = CStr(LanguageChoice.EditValue)
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
-                    text = CStr(GetRegionChoice().EditValue)
-                    valueList &= text & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(GetEndDateEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                    text = CStr(RegionChoice.EditValue)
+                    valueList &= text & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
                         areaValue = CStr(GetAreaChoice().EditValue)
                     Else
@@ -190,21 +190,21 @@ Partial Class BatchProcessForm
                     End If
                     text = areaValue
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
-                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetServerNameEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     valueList += CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1143172903)))) & CallerVerifier.GetString2(-1144016215)
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
-                    If GridHelper.ValidateLookUpEdit(GetLocaleChoice(), String.Empty, False, False) Then
-                        valueList &= GetLocaleChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                    If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
+                        valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     Else
                         valueList &= CallerVerifier.GetString2(-1144185920)
                     End If
-                    If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                        valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                    If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                        valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     Else
                         valueList &= CallerVerifier.GetString2(-1144185920)
                     End If
-                    If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                        valueList &= GetTimeZoneChoice().EditValue.ToString
+                    If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                        valueList &= TimeZoneChoice.EditValue.ToString
                     Else
                         valueList &= CallerVerifier.GetString2(-1144224437)
                     End If
@@ -226,22 +226,22 @@ Partial Class BatchProcessForm
                             lineNo += 1
                             valueList = clientId.ToString & CallerVerifier.GetString2(-1143118914) & lineNo.ToString & CallerVerifier.GetString2(-1144016215)
                             text = CStr(lineView(CallerVerifier.GetString2(-1143118951)))
-                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(GetVerboseCheck().Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
+                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(VerboseCheck.Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(clientRow(CallerVerifier.GetString2(-1143119175)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(lineView(CallerVerifier.GetString2(-1143118999)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 10, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(lineView(CallerVerifier.GetString2(-1144074388)))
-                            text = CStr(IIf(GetVerboseCheck().Checked, text.ToUpper, text))
+                            text = CStr(IIf(VerboseCheck.Checked, text.ToUpper, text))
                             internalId = CInt(DataAccess.LookupOrInsertId(sqlCmd, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), text, 40))
                             valueList &= SaveRecordSql(sqlCmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), text, CallerVerifier.GetString2(-1144117347), CStr(internalId), 40, CallerVerifier.GetString2(-1144234784), extraFilter) & CallerVerifier.GetString2(-1144066343)
-                            If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                                valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                                valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
-                            If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                                valueList &= GetTimeZoneChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                                valueList &= TimeZoneChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
@@ -272,44 +272,44 @@ Partial Class BatchProcessForm
                     End If
                 End If
 
-                If clientId = 0 And GetCompressCheck().Checked Then
+                If clientId = 0 And CompressCheck.Checked Then
                     text = CStr(docRow(CallerVerifier.GetString2(-1143172615)))
                     text2 = CStr(docRow(CallerVerifier.GetString2(-1143172689)))
-                    text = AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text2.ToUpper, text2))
+                    text = AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text2.ToUpper, text2))
                     commandSql = CallerVerifier.GetString2(-1143118825) & text & CallerVerifier.GetString2(-1143118381) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1144168698)))) & CallerVerifier.GetString2(-1144101318)
                     sqlCmd.CommandText = commandSql
                     clientId = CInt(sqlCmd.ExecuteScalar)
                     If clientId = 0 Then
-                        If Not IsDate(GetEndDateEdit().EditValue) Then
+                        If Not IsDate(EndDateEdit.EditValue) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
-                        If Not GridHelper.ValidateLookUpEdit(GetLanguageChoice(), String.Empty, False, False) Then
+                        If Not GridHelper.ValidateLookUpEdit(LanguageChoice, String.Empty, False, False) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
-                        If Not GridHelper.ValidateLookUpEdit(GetRegionChoice(), String.Empty, False, False) Then
+                        If Not GridHelper.ValidateLookUpEdit(RegionChoice, String.Empty, False, False) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
 
-                        If GetLoggingCheck().Checked Then
+                        If LoggingCheck.Checked Then
                             docNumber = docNumber + 1
                         End If
-                        valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(GetUserEdit().EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
+                        valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(UserEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1143172615)))
                         text2 = CStr(docRow(CallerVerifier.GetString2(-1143172689)))
-                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
+                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1143119175)))
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1144168698)))
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1143119223)))
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
-                        text = CStr(GetLanguageChoice().EditValue)
+                        text = CStr(LanguageChoice.EditValue)
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
-                        text = CStr(GetRegionChoice().EditValue)
-                        valueList &= text & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(GetEndDateEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                        text = CStr(RegionChoice.EditValue)
+                        valueList &= text & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144016215)
                         If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
                             areaValue = CStr(GetAreaChoice().EditValue)
                         Else
@@ -317,20 +317,20 @@ Partial Class BatchProcessForm
                         End If
                         text = areaValue
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
-                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetServerNameEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
-                        If GridHelper.ValidateLookUpEdit(GetLocaleChoice(), String.Empty, False, False) Then
-                            valueList &= GetLocaleChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
+                            valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                         Else
                             valueList &= CallerVerifier.GetString2(-1144185920)
                         End If
-                        If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                            valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                            valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                         Else
                             valueList &= CallerVerifier.GetString2(-1144185920)
                         End If
-                        If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                            valueList &= GetTimeZoneChoice().EditValue.ToString
+                        If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                            valueList &= TimeZoneChoice.EditValue.ToString
                         Else
                             valueList &= CallerVerifier.GetString2(-1144224437)
                         End If
@@ -350,22 +350,22 @@ Partial Class BatchProcessForm
                         If clientId > 0 Then
                             valueList = clientId.ToString & CallerVerifier.GetString2(-1143118083)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143118114)))
-                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(GetVerboseCheck().Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
+                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(VerboseCheck.Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143119175)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143118170)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 10, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143118193)))
-                            text = CStr(IIf(GetVerboseCheck().Checked, text.ToUpper, text))
+                            text = CStr(IIf(VerboseCheck.Checked, text.ToUpper, text))
                             internalId = CInt(DataAccess.LookupOrInsertId(sqlCmd, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), text, 40))
                             valueList &= SaveRecordSql(sqlCmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), text, CallerVerifier.GetString2(-1144117347), CStr(internalId), 40, CallerVerifier.GetString2(-1144234784), extraFilter) & CallerVerifier.GetString2(-1144066343)
-                            If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                                valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                                valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
-                            If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                                valueList &= GetTimeZoneChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                                valueList &= TimeZoneChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
@@ -411,17 +411,17 @@ Partial Class BatchProcessForm
                     seriesName = String.Empty
                     seriesNumber = 0
                 End If
-                commandSql = CallerVerifier.GetString2(-1144354850) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                commandSql = CallerVerifier.GetString2(-1144354850) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 sqlCmd.CommandText = commandSql
                 docTypeId = CInt(sqlCmd.ExecuteScalar)
-                If GridHelper.ValidateLookUpEdit(GetSecondaryChoice(), String.Empty, False, False) Then
-                    secondaryValue = CStr(GetSecondaryChoice().EditValue)
+                If GridHelper.ValidateLookUpEdit(SecondaryChoice, String.Empty, False, False) Then
+                    secondaryValue = CStr(SecondaryChoice.EditValue)
                 Else
                     secondaryValue = CallerVerifier.GetString2(-1144224437)
                 End If
 
-                commandSql = CallerVerifier.GetString2(-1143118057) & clientId.ToString & CallerVerifier.GetString2(-1144066343) & partnerId.ToString & CallerVerifier.GetString2(-1144120393) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(seriesName) & CallerVerifier.GetString2(-1144016215) _
-                    & IIf(seriesNumber = 0, CallerVerifier.GetString2(-1144224437), seriesNumber.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144252568) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144354406) & secondaryValue & CallerVerifier.GetString2(-1144066343) & GetTertiaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144120393) _
+                commandSql = CallerVerifier.GetString2(-1143118057) & clientId.ToString & CallerVerifier.GetString2(-1144066343) & partnerId.ToString & CallerVerifier.GetString2(-1144120393) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(seriesName) & CallerVerifier.GetString2(-1144016215) _
+                    & IIf(seriesNumber = 0, CallerVerifier.GetString2(-1144224437), seriesNumber.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144252568) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144354406) & secondaryValue & CallerVerifier.GetString2(-1144066343) & TertiaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144120393) _
                     & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(headerCode) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(headerName) & CallerVerifier.GetString2(-1144016215) & IIf(docTypeId = 0, CallerVerifier.GetString2(-1144224437), docTypeId.ToString) & CallerVerifier.GetString2(-1144066343) _
                     & docRow(CallerVerifier.GetString2(-1143174185)) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1143117738)))) & CallerVerifier.GetString2(-1143165451) & CallerVerifier.GetString2(-1143117792)
                 sqlCmd.CommandText = commandSql
@@ -501,7 +501,7 @@ Partial Class BatchProcessForm
                             sqlCmd.CommandText = lineSql
                             sqlCmd.ExecuteNonQuery()
 
-                            If GetArchiveCheck().Checked Then
+                            If ArchiveCheck.Checked Then
                                 sqlCmd.CommandText = CallerVerifier.GetString2(-1144349263)
                                 lineId = CInt(sqlCmd.ExecuteScalar)
                                 If lineId > 0 Then
@@ -683,9 +683,9 @@ Partial Class BatchProcessForm
             Finally
             End Try
         Else
-            If GetLoggingCheck().Checked Then
+            If LoggingCheck.Checked Then
                 Try
-                    docNumber = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143169228) & GetUserEdit().EditValue.ToString & CallerVerifier.GetString2(-1144100262))
+                    docNumber = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143169228) & UserEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262))
                 Catch
                 End Try
             End If
@@ -697,11 +697,11 @@ Partial Class BatchProcessForm
             oleTrans = oleConn.BeginTransaction
             oleCmd.Connection = oleConn
             oleCmd.Transaction = oleTrans
-            commandSql = CallerVerifier.GetString2(-1144349925) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+            commandSql = CallerVerifier.GetString2(-1144349925) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
             oleCmd.CommandText = commandSql
             formId = CInt(oleCmd.ExecuteScalar)
             If formId = 0 Then
-                formId = CInt(GetPrimaryChoice().EditValue)
+                formId = CInt(PrimaryChoice.EditValue)
             End If
             commandSql = CallerVerifier.GetString2(-1144349518) & formId.ToString & CallerVerifier.GetString2(-1144100262)
             oleCmd.CommandText = commandSql
@@ -715,24 +715,24 @@ Partial Class BatchProcessForm
 
             For Each docRow As DataRow In documentsTable.Rows
                 Application.DoEvents()
-                GetProgressBar().PerformStep()
-                GetProgressBar().Update()
-                GetTitleLabel().Text = CStr(_currentIndex + 1)
-                GetTitleLabel().Refresh()
+                ProgressBar.PerformStep()
+                ProgressBar.Update()
+                TitleLabel.Text = CStr(_currentIndex + 1)
+                TitleLabel.Refresh()
 
                 commandSql = CallerVerifier.GetString2(-1143119680) & docRow(CallerVerifier.GetString2(-1143172903)) & CallerVerifier.GetString2(-1144101318)
                 oleCmd.CommandText = commandSql
                 clientId = CInt(oleCmd.ExecuteScalar)
-                If docRow(CallerVerifier.GetString2(-1143172903)) > 0 And clientId = 0 And GetCacheCheck().Checked Then
-                    If Not IsDate(GetEndDateEdit().EditValue) Then
+                If docRow(CallerVerifier.GetString2(-1143172903)) > 0 And clientId = 0 And CacheCheck.Checked Then
+                    If Not IsDate(EndDateEdit.EditValue) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End If
-                    If Not GridHelper.ValidateLookUpEdit(GetLanguageChoice(), String.Empty, False, False) Then
+                    If Not GridHelper.ValidateLookUpEdit(LanguageChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End If
-                    If Not GridHelper.ValidateLookUpEdit(GetRegionChoice(), String.Empty, False, False) Then
+                    If Not GridHelper.ValidateLookUpEdit(RegionChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End If
@@ -743,23 +743,23 @@ Partial Class BatchProcessForm
                         oleTrans.Rollback()
                         Exit Sub
                     End If
-                    If GetLoggingCheck().Checked Then
+                    If LoggingCheck.Checked Then
                         docNumber = docNumber + 1
                     End If
-                    valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(GetUserEdit().EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
+                    valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(UserEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1143172615)))
                     text2 = CStr(clientRow(CallerVerifier.GetString2(-1143172689)))
-                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
+                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1143119175)))
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1144168698)))
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                     text = CStr(clientRow(CallerVerifier.GetString2(-1143119223)))
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
-                    text = CStr(GetLanguageChoice().EditValue)
+                    text = CStr(LanguageChoice.EditValue)
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
-                    text = CStr(GetRegionChoice().EditValue)
-                    valueList &= text & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(GetEndDateEdit().Text) & CallerVerifier.GetString2(-1144506512)
+                    text = CStr(RegionChoice.EditValue)
+                    valueList &= text & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144506512)
                     If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
                         areaValue = CStr(GetAreaChoice().EditValue)
                     Else
@@ -767,21 +767,21 @@ Partial Class BatchProcessForm
                     End If
                     text = areaValue
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
-                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetServerNameEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     valueList += CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1143172903)))) & CallerVerifier.GetString2(-1144016215)
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
-                    If GridHelper.ValidateLookUpEdit(GetLocaleChoice(), String.Empty, False, False) Then
-                        valueList &= GetLocaleChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                    If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
+                        valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     Else
                         valueList &= CallerVerifier.GetString2(-1144185920)
                     End If
-                    If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                        valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                    If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                        valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     Else
                         valueList &= CallerVerifier.GetString2(-1144185920)
                     End If
-                    If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                        valueList &= GetTimeZoneChoice().EditValue.ToString
+                    If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                        valueList &= TimeZoneChoice.EditValue.ToString
                     Else
                         valueList &= CallerVerifier.GetString2(-1144224437)
                     End If
@@ -808,22 +808,22 @@ Partial Class BatchProcessForm
                             lineNo += 1
                             valueList = clientId.ToString & CallerVerifier.GetString2(-1143118914) & lineNo.ToString & CallerVerifier.GetString2(-1144016215)
                             text = CStr(lineView(CallerVerifier.GetString2(-1143118951)))
-                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(GetVerboseCheck().Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
+                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(VerboseCheck.Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(clientRow(CallerVerifier.GetString2(-1143119175)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(lineView(CallerVerifier.GetString2(-1143118999)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 10, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(lineView(CallerVerifier.GetString2(-1144074388)))
-                            text = CStr(IIf(GetVerboseCheck().Checked, text.ToUpper, text))
+                            text = CStr(IIf(VerboseCheck.Checked, text.ToUpper, text))
                             internalId = CInt(DataAccess.LookupOrInsertId(oleCmd, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), text, 40))
                             valueList &= SaveRecordOleDb(oleCmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), text, CallerVerifier.GetString2(-1144117347), CStr(internalId), 40, CallerVerifier.GetString2(-1144234784), extraFilter) & CallerVerifier.GetString2(-1144066343)
-                            If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                                valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                                valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
-                            If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                                valueList &= GetTimeZoneChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                                valueList &= TimeZoneChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
@@ -854,45 +854,45 @@ Partial Class BatchProcessForm
                     End If
                 End If
 
-                If clientId = 0 And GetCompressCheck().Checked Then
+                If clientId = 0 And CompressCheck.Checked Then
                     text = CStr(docRow(CallerVerifier.GetString2(-1143172615)))
                     text2 = CStr(docRow(CallerVerifier.GetString2(-1143172689)))
-                    text = AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text2.ToUpper, text2))
+                    text = AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text2.ToUpper, text2))
                     commandSql = CallerVerifier.GetString2(-1143118825) & text & CallerVerifier.GetString2(-1143118381) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1144168698)))) & CallerVerifier.GetString2(-1144101318)
                     oleCmd.CommandText = commandSql
                     clientId = CInt(oleCmd.ExecuteScalar)
 
                     If clientId = 0 Then
-                        If Not IsDate(GetEndDateEdit().EditValue) Then
+                        If Not IsDate(EndDateEdit.EditValue) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
-                        If Not GridHelper.ValidateLookUpEdit(GetLanguageChoice(), String.Empty, False, False) Then
+                        If Not GridHelper.ValidateLookUpEdit(LanguageChoice, String.Empty, False, False) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
-                        If Not GridHelper.ValidateLookUpEdit(GetRegionChoice(), String.Empty, False, False) Then
+                        If Not GridHelper.ValidateLookUpEdit(RegionChoice, String.Empty, False, False) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
                         End If
 
-                        If GetLoggingCheck().Checked Then
+                        If LoggingCheck.Checked Then
                             docNumber = docNumber + 1
                         End If
-                        valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(GetUserEdit().EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
+                        valueList = CallerVerifier.GetString2(-1144101247) & docNumber.ToString.PadLeft(CInt(UserEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1143172615)))
                         text2 = CStr(docRow(CallerVerifier.GetString2(-1143172689)))
-                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(GetVerboseCheck().Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
+                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text.ToUpper, text)) & CallerVerifier.GetString2(-1144118488) & AppHelper.EscapeQuotes(IIf(VerboseCheck.Checked, text2.ToUpper, text2)) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1143119175)))
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1144168698)))
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                         text = CStr(docRow(CallerVerifier.GetString2(-1143119223)))
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
-                        text = CStr(GetLanguageChoice().EditValue)
+                        text = CStr(LanguageChoice.EditValue)
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
-                        text = CStr(GetRegionChoice().EditValue)
-                        valueList &= text & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(GetEndDateEdit().Text) & CallerVerifier.GetString2(-1144506512)
+                        text = CStr(RegionChoice.EditValue)
+                        valueList &= text & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144506512)
                         If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
                             areaValue = CStr(GetAreaChoice().EditValue)
                         Else
@@ -900,20 +900,20 @@ Partial Class BatchProcessForm
                         End If
                         text = areaValue
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
-                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetServerNameEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
-                        If GridHelper.ValidateLookUpEdit(GetLocaleChoice(), String.Empty, False, False) Then
-                            valueList &= GetLocaleChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
+                            valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                         Else
                             valueList &= CallerVerifier.GetString2(-1144185920)
                         End If
-                        If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                            valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                            valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                         Else
                             valueList &= CallerVerifier.GetString2(-1144185920)
                         End If
-                        If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                            valueList &= GetTimeZoneChoice().EditValue.ToString
+                        If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                            valueList &= TimeZoneChoice.EditValue.ToString
                         Else
                             valueList &= CallerVerifier.GetString2(-1144224437)
                         End If
@@ -932,22 +932,22 @@ Partial Class BatchProcessForm
                         If clientId > 0 Then
                             valueList = clientId.ToString & CallerVerifier.GetString2(-1143118083)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143118114)))
-                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(GetVerboseCheck().Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
+                            valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(IIf(VerboseCheck.Checked, text.ToUpper, text), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143119175)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143118170)))
                             valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(text, 10, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144016215)
                             text = CStr(docRow(CallerVerifier.GetString2(-1143118193)))
-                            text = CStr(IIf(GetVerboseCheck().Checked, text.ToUpper, text))
+                            text = CStr(IIf(VerboseCheck.Checked, text.ToUpper, text))
                             internalId = CInt(DataAccess.LookupOrInsertId(oleCmd, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), text, 40))
                             valueList &= SaveRecordOleDb(oleCmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), text, CallerVerifier.GetString2(-1144117347), CStr(internalId), 40, CallerVerifier.GetString2(-1144234784), extraFilter) & CallerVerifier.GetString2(-1144066343)
-                            If GridHelper.ValidateLookUpEdit(GetThemeChoice(), String.Empty, False, False) Then
-                                valueList &= GetThemeChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(ThemeChoice, String.Empty, False, False) Then
+                                valueList &= ThemeChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
-                            If GridHelper.ValidateLookUpEdit(GetTimeZoneChoice(), String.Empty, False, False) Then
-                                valueList &= GetTimeZoneChoice().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                            If GridHelper.ValidateLookUpEdit(TimeZoneChoice, String.Empty, False, False) Then
+                                valueList &= TimeZoneChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                             Else
                                 valueList &= CallerVerifier.GetString2(-1144185920)
                             End If
@@ -993,11 +993,11 @@ Partial Class BatchProcessForm
                     seriesNumber = 0
                 End If
 
-                commandSql = CallerVerifier.GetString2(-1143115217) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                commandSql = CallerVerifier.GetString2(-1143115217) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 oleCmd.CommandText = commandSql
                 docTypeId = CInt(oleCmd.ExecuteScalar)
-                If GridHelper.ValidateLookUpEdit(GetSecondaryChoice(), String.Empty, False, False) Then
-                    secondaryValue = CStr(GetSecondaryChoice().EditValue)
+                If GridHelper.ValidateLookUpEdit(SecondaryChoice, String.Empty, False, False) Then
+                    secondaryValue = CStr(SecondaryChoice.EditValue)
                 Else
                     secondaryValue = CallerVerifier.GetString2(-1144224437)
                 End If
@@ -1006,8 +1006,8 @@ Partial Class BatchProcessForm
 
                 itemName = CallerVerifier.GetString2(-1143114798) & docRow(CallerVerifier.GetString2(-1143174185)).ToString.PadLeft(7, "0"c) & CallerVerifier.GetString2(-1144108132) & docRow(CallerVerifier.GetString2(-1143117738))
 
-                commandSql = CallerVerifier.GetString2(-1143114873) & clientId.ToString & CallerVerifier.GetString2(-1144066343) & partnerId.ToString & CallerVerifier.GetString2(-1144120393) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(seriesName) & CallerVerifier.GetString2(-1144016215) _
-                    & IIf(seriesNumber = 0, CallerVerifier.GetString2(-1144224437), seriesNumber.ToString) & CallerVerifier.GetString2(-1144349237) & IIf(Not GetEnableCheck().Checked, AppHelper.SwapDayMonthFormat(GetStartDateEdit().Text), AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate())) & CallerVerifier.GetString2(-1144349246) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144354406) & secondaryValue & CallerVerifier.GetString2(-1144066343) & GetTertiaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144120393) _
+                commandSql = CallerVerifier.GetString2(-1143114873) & clientId.ToString & CallerVerifier.GetString2(-1144066343) & partnerId.ToString & CallerVerifier.GetString2(-1144120393) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(seriesName) & CallerVerifier.GetString2(-1144016215) _
+                    & IIf(seriesNumber = 0, CallerVerifier.GetString2(-1144224437), seriesNumber.ToString) & CallerVerifier.GetString2(-1144349237) & IIf(Not EnableCheck.Checked, AppHelper.SwapDayMonthFormat(StartDateEdit.Text), AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate())) & CallerVerifier.GetString2(-1144349246) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144354406) & secondaryValue & CallerVerifier.GetString2(-1144066343) & TertiaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144120393) _
                     & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(headerCode) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(headerName) & CallerVerifier.GetString2(-1144016215) & IIf(docTypeId = 0, CallerVerifier.GetString2(-1144224437), docTypeId.ToString) & CallerVerifier.GetString2(-1144066343) _
                     & IIf(serviceId = 0, CallerVerifier.GetString2(-1144224437), serviceId.ToString) & CallerVerifier.GetString2(-1144066343) & docRow(CallerVerifier.GetString2(-1143174185)) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(itemName) & CallerVerifier.GetString2(-1143165451) & CallerVerifier.GetString2(-1143114543)
                 oleCmd.CommandText = commandSql
@@ -1083,7 +1083,7 @@ Partial Class BatchProcessForm
                             oleCmd.CommandText = lineSql
                             oleCmd.ExecuteNonQuery()
 
-                            If GetArchiveCheck().Checked Then
+                            If ArchiveCheck.Checked Then
                                 oleCmd.CommandText = CallerVerifier.GetString2(-1144349263)
                                 lineId = CInt(oleCmd.ExecuteScalar)
                                 If lineId > 0 Then
@@ -1259,7 +1259,7 @@ Partial Class BatchProcessForm
                     GetCancelButton().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968)) & CallerVerifier.GetString2(-1144118488) & _selectedIds.Count.ToString()
                     GetCancelButton().Visible = True
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False) = 1 Then
-                        commandSql = CallerVerifier.GetString2(-1143114379) & GetPrimaryChoice().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        commandSql = CallerVerifier.GetString2(-1143114379) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         Dim uploadFlag As Integer = DataAccess2.ExecuteScalarInt(commandSql)
                         If uploadFlag <> 0 Then
                             For i As Integer = 0 To _selectedIds.Count - 1

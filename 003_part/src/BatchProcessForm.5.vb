@@ -309,12 +309,12 @@ Partial Public NotInheritable Class BatchProcessForm
 
 #Region "Menu"
     Private Sub SetButtonsVisible(visible As Boolean)
-        GetStartDateLabel().Visible = visible
-        GetStartDateEdit().Visible = visible
+        StartDateLabel.Visible = visible
+        StartDateEdit.Visible = visible
     End Sub
 
     Private Sub OnToggleVisibility(obj As Object, e As EventArgs)
-        SetButtonsVisible(Not GetEnableCheck().Checked)
+        SetButtonsVisible(Not EnableCheck.Checked)
     End Sub
 
     Private Sub OnPrintClick(sender As Object, e As EventArgs)

@@ -510,7 +510,7 @@ Partial Public NotInheritable Class BatchProcessForm2
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) = False) Then
-                Dim gridFrm As New RecordGridForm17(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, GetCategoryLookUp(), Nothing)
+                Dim gridFrm As New RecordGridForm17(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, CategoryLookUp, Nothing)
                 AddOwnedForm(gridFrm)
                 gridFrm.Show()
             End If

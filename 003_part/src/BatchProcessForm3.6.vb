@@ -19,16 +19,16 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ' ISNULL turns NULL paths into '', so the length test below skips NULL and empty
                 ' links alike and never passes DBNull to File.Exists.
                 Dim tb As DataTable = DataAccess2.FillDataTable("Select isnull(gambar_key1,'') as gambar_key1,kode_Barang from " & DataAccess.BuildQualifiedPath("mDtbarang", "") & " where toko_kode='" & SqlText(ContextName) & "'", "")
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = tb.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = tb.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
                 GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
                 For Each row As DataRow In tb.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     ' DoEvents keeps the bar repainting, and it also lets other handlers on this
                     ' form run in the middle of the loop.
                     Application.DoEvents()
@@ -55,14 +55,14 @@ Partial Public NotInheritable Class BatchProcessForm3
                 DataAccess.ControlTypeName = "Select isnull(gambar_key1,'') as gambar_key1,kode_Barang from " & DataAccess.BuildQualifiedPath("mDtbarang", "") & " where toko_kode!='" & SqlText(ContextName) & "'"
 
                 tb = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "")
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = tb.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = tb.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For Each row As DataRow In tb.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If row("gambar_key1").ToString.Length > 0 Then
                         If Not File.Exists(row("gambar_key1")) Then
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ' Nothing is written until both scans finish. An exception during a scan reaches
                 ' the Catch with the list unsent, so the database is left untouched.
                 If isi.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -116,16 +116,16 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim isi = New List(Of String)
 
                 Dim p As Integer = 0
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
                 ' If SelectedItems is empty, the loop does not run and no statement is sent. If it
                 ' is Nothing, the exception is shown by the Catch below.
-                GetProgressBar().Properties.Maximum = SelectedItems.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For p = 0 To SelectedItems.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If GetDeletedCheck().Checked Then
                         ' Each selected branch yields one statement per ticked table. For example,
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If isi.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -159,16 +159,16 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim isi = New List(Of String)
 
                 Dim tb As DataTable = DataAccess2.FillDataTable("Select kode_Barang,kode_Barang_alternatif from " & DataAccess.BuildQualifiedPath("mDtbarang", "") & " where toko_kode='" & SqlText(ContextName) & "'", "mdtbarang2")
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = tb.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = tb.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
                 GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
                 For Each row As DataRow In tb.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     Dim temp As String = row("kode_Barang")
                     Dim temp_hasil As String = temp
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If isi.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -223,14 +223,14 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim isi = New List(Of String)
 
                 Dim p As Integer = 0
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = SelectedItems.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For p = 0 To SelectedItems.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If GetDeletedCheck().Checked Then
                         isi.Add("Update mDtbarang Set kode_Barang=kode_Barang + '" & SqlText(SelectedItems(p)) & "'")
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If isi.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -278,17 +278,17 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ' "AB01".
                 tb_mstock.PrimaryKey = {tb_mstock.Columns("kode_Barang")}
 
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
                 ' The maximum is the product count, but the loop below steps once per file.
-                GetProgressBar().Properties.Maximum = tb_mstock.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Maximum = tb_mstock.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
                 GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
                 For Each imageFile As String In dirFiles
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
 
                     ' The file name without extension is the product code. For example,
@@ -308,7 +308,7 @@ Partial Public NotInheritable Class BatchProcessForm3
 
 
                 If isi.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -347,17 +347,17 @@ Partial Public NotInheritable Class BatchProcessForm3
                         ",c.merek,d.lokasi_fix1,e.lokasi_fix2,a.* from mDtbarang a inner join mToko b on a.toko_kode=b.toko_kode inner join mKategori c on a.kategori_kode=c.kategori_kode inner join mDtbarang_lokasi1 d on d.kode_Barang=a.kode_Barang inner join mDtbarang_lokasi2 e on e.kode_Barang=a.kode_Barang where a.kategori_kode='" &
                         SqlText(GetLookUpA().EditValue) & "' and a.toko_kode='" & SqlText(ContextName) & "'"
                 Dim tb As DataTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "mdtbarang2")
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = tb.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = tb.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
                 GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
                 For Each row As DataRow In tb.Rows
                     xjml += 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
 
                     Dim xtemp As String = String.Empty
@@ -384,7 +384,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If isi.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)

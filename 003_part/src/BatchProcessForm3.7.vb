@@ -8,17 +8,17 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143208290)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim fix As New List(Of String)
                 Dim VTSZ As DataTable = DataAccess2.FillDataTable(CallerVerifier.GetString2(-1143206834) + ContextName + CallerVerifier.GetString2(-1143206424) & GetLookUpA().EditValue & CallerVerifier.GetString2(-1144100262), CallerVerifier.GetString2(-1143207981))
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = VTSZ.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = VTSZ.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim changedCount As Integer = 0
 
                 GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
                 For Each row As DataRow In VTSZ.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     Dim value As String = row.Item(CallerVerifier.GetString2(-1143206454))
                     Dim newvalue As String = value
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
                 If fix.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -64,19 +64,19 @@ Partial Public NotInheritable Class BatchProcessForm3
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143206508)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim fix As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = SelectedItems.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     fix.Add(CallerVerifier.GetString2(-1143206209) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If fix.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -91,19 +91,19 @@ Partial Public NotInheritable Class BatchProcessForm3
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143206508)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim fix As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = SelectedItems.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     fix.Add(CallerVerifier.GetString2(-1143206367) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If fix.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
@@ -122,11 +122,11 @@ Partial Public NotInheritable Class BatchProcessForm3
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim fix As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = SelectedItems.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim eloidezo As String = DatabaseHelper.ToSqlDateTime(GetDateA().Text)
                 If eloidezo = String.Empty Then
                     eloidezo = CallerVerifier.GetString2(-1144224437)
@@ -142,15 +142,15 @@ Partial Public NotInheritable Class BatchProcessForm3
                     conditionText = CallerVerifier.GetString2(-1143205991)
                 End If
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     fix.Add(CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144066343) &
                             conditionText & CallerVerifier.GetString2(-1144506537) & eloidezo & CallerVerifier.GetString2(-1144354543) &
                             SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If fix.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().axpd = True
                 ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)

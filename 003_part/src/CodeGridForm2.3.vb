@@ -44,41 +44,41 @@ Partial Public NotInheritable Class CodeGridForm2
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142145349)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            GetTextOne().Tag = 0
-            GetTextFourteen().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) + FormLauncher.ColorSchemeIndex.ToString()
-            GetLookupFour().Tag = CallerVerifier.GetString2(-1144310755) + TranslationModule.Translate(CallerVerifier.GetString2(-1143367266)) + CallerVerifier.GetString2(-1143353850) + TranslationModule.Translate(CallerVerifier.GetString2(-1143367309)) + CallerVerifier.GetString2(-1144310401) + TranslationModule.Translate(CallerVerifier.GetString2(-1143367340)) + CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookupFour(), CStr(Me.GetLookupFour().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetLookupOne().Tag = CallerVerifier.GetString2(-1142415603) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143949733), String.Empty, False) & CallerVerifier.GetString2(-1142366044)
-            GridHelper.BindLookUpFromFile(GetLookupOne(), CStr(Me.GetLookupOne().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143368362), String.Empty, False, 12)
-            GetLookupThree().Tag = CallerVerifier.GetString2(-1142366061) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookupThree(), CStr(Me.GetLookupThree().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
-            GetLookupTwo().Tag = CallerVerifier.GetString2(-1142094341) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookupTwo(), CStr(Me.GetLookupTwo().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
-            GetLookupTwo().Tag = CallerVerifier.GetString2(-1142094341) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            TextOne.Tag = 0
+            TextFourteen.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) + FormLauncher.ColorSchemeIndex.ToString()
+            LookupFour.Tag = CallerVerifier.GetString2(-1144310755) + TranslationModule.Translate(CallerVerifier.GetString2(-1143367266)) + CallerVerifier.GetString2(-1143353850) + TranslationModule.Translate(CallerVerifier.GetString2(-1143367309)) + CallerVerifier.GetString2(-1144310401) + TranslationModule.Translate(CallerVerifier.GetString2(-1143367340)) + CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookupFour, CStr(Me.LookupFour.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            LookupOne.Tag = CallerVerifier.GetString2(-1142415603) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143949733), String.Empty, False) & CallerVerifier.GetString2(-1142366044)
+            GridHelper.BindLookUpFromFile(LookupOne, CStr(Me.LookupOne.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143368362), String.Empty, False, 12)
+            LookupThree.Tag = CallerVerifier.GetString2(-1142366061) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(LookupThree, CStr(Me.LookupThree.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            LookupTwo.Tag = CallerVerifier.GetString2(-1142094341) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(LookupTwo, CStr(Me.LookupTwo.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            LookupTwo.Tag = CallerVerifier.GetString2(-1142094341) + DataAccess.ExportFolderName + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             ' Edit values are assigned after binding, so the lookups have rows to match against.
-            GetLookupThree().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1145004340))
-            GetLookupTwo().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1145004321))
-            GetLookupSix().Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
-            GridHelper.BindLookUpFromFile(GetLookupSix(), CStr(GetLookupSix().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
+            LookupThree.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1145004340))
+            LookupTwo.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1145004321))
+            LookupSix.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
+            GridHelper.BindLookUpFromFile(LookupSix, CStr(LookupSix.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
             ' The stored setting is parsed only when non-empty. A non-numeric value throws, and
             ' the outer handler then skips every remaining load step.
             If (DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), String.Empty)).ToString.Length > 0 Then
-                GetLookupSix().EditValue = Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), DBNull.Value)))
+                LookupSix.EditValue = Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), DBNull.Value)))
             End If
 
-            GetLookupFive().Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
-            GridHelper.BindLookUpFromFile(GetLookupFive(), CStr(GetLookupFive().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
+            LookupFive.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
+            GridHelper.BindLookUpFromFile(LookupFive, CStr(LookupFive.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
             If (DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), String.Empty)).ToString.Length > 0 Then
-                GetLookupFive().EditValue = Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), DBNull.Value)))
+                LookupFive.EditValue = Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), DBNull.Value)))
             End If
             ' Order matters here. LoadRecord fills _selection for ApplyColumnLayout, and
             ' CreateEditors looks up grid columns by name, so the grid must be loaded first.
             LoadRecord()
             LoadGridData()
-            GridHelper.ApplyColumnLayout(GetDataGridView(), _selection, _columnNames)
+            GridHelper.ApplyColumnLayout(DataGridView, _selection, _columnNames)
             CreateEditors()
-            StyleGridColumns(GetDataGridView())
-            GridHelper.HideGridColumn(GetDataGridView(), CallerVerifier.GetString2(-1142365720))
+            StyleGridColumns(DataGridView)
+            GridHelper.HideGridColumn(DataGridView, CallerVerifier.GetString2(-1142365720))
         Catch ex As Exception
             ' Any load failure is shown for 10000 ms (10 seconds), and the remaining steps are
             ' skipped.
@@ -91,14 +91,14 @@ Partial Public NotInheritable Class CodeGridForm2
 
     Private Sub OnSelectionChanged(ByVal aa As Object, ByVal as1 As System.EventArgs)
         Try
-            If GridHelper.ValidateLookUpEdit(GetLookupOne(), String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(LookupOne, String.Empty, False, False) Then
                 CalculateLine()
             Else
                 ' When LookupOne is not valid, the dependent fields and the grid are cleared. Tag
                 ' goes back to 0, its value before any selection.
-                GetTextOne().EditValue = String.Empty
-                Me.GetTextOne().Tag = 0
-                GetTextFourteen().EditValue = 0.0
+                TextOne.EditValue = String.Empty
+                Me.TextOne.Tag = 0
+                TextFourteen.EditValue = 0.0
                 GetDataGrid().DataSource = Nothing
             End If
         Catch
@@ -106,23 +106,23 @@ Partial Public NotInheritable Class CodeGridForm2
     End Sub
     Private Sub CalculateLine()
         Try
-            GetSpinOne().EditValue = 1.0
+            SpinOne.EditValue = 1.0
             ' TextOne.Tag holds the id read for the selected LookupOne value. The next two queries
             ' and the tax query use it, so this step must run first.
-            GetTextOne().Tag = DataAccess2.ExecuteScalarInt(CStr(CallerVerifier.GetString2(-1142365698) & GetLookupOne().EditValue & CallerVerifier.GetString2(-1144253922)))
-            GetTextOne().EditValue = DataAccess2.ExecuteScalarString(CStr(CallerVerifier.GetString2(-1142365813) & GetTextOne().Tag & CallerVerifier.GetString2(-1144253922)))
-            GetTextFourteen().EditValue = DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365875) & GetTextOne().Tag & CallerVerifier.GetString2(-1144253922)))
+            TextOne.Tag = DataAccess2.ExecuteScalarInt(CStr(CallerVerifier.GetString2(-1142365698) & LookupOne.EditValue & CallerVerifier.GetString2(-1144253922)))
+            TextOne.EditValue = DataAccess2.ExecuteScalarString(CStr(CallerVerifier.GetString2(-1142365813) & TextOne.Tag & CallerVerifier.GetString2(-1144253922)))
+            TextFourteen.EditValue = DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365875) & TextOne.Tag & CallerVerifier.GetString2(-1144253922)))
 
-            GetTextSeven().Text = CStr(DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365947) & GetLookupOne().EditValue & CallerVerifier.GetString2(-1144253922))))
-            GetTextSix().Text = CStr(DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365474) & GetLookupOne().EditValue & CallerVerifier.GetString2(-1144253922))))
-            GetTextFour().Text = CStr(DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365589) & GetLookupOne().EditValue & CallerVerifier.GetString2(-1144253922))))
+            TextSeven.Text = CStr(DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365947) & LookupOne.EditValue & CallerVerifier.GetString2(-1144253922))))
+            TextSix.Text = CStr(DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365474) & LookupOne.EditValue & CallerVerifier.GetString2(-1144253922))))
+            TextFour.Text = CStr(DataAccess2.ExecuteScalarDecimal(CStr(CallerVerifier.GetString2(-1142365589) & LookupOne.EditValue & CallerVerifier.GetString2(-1144253922))))
             ' The grid is reloaded for the new selection before its column is summed. Summing
             ' first would use the previous rows.
             LoadGridData()
-            GetTextThree().EditValue = GridHelper.SumGridColumnRounded(GetDataGridView(), CallerVerifier.GetString2(-1144113078), String.Empty, String.Empty, True)
+            TextThree.EditValue = GridHelper.SumGridColumnRounded(DataGridView, CallerVerifier.GetString2(-1144113078), String.Empty, String.Empty, True)
             ' TextNine mirrors TextThree so that the subtotal path uses the same grid sum.
-            GetTextNine().EditValue = GetTextThree().EditValue
-            DataAccess.ControlTypeName = CStr(CallerVerifier.GetString2(-1144209594) + MainMenuHelper.EditionName + CallerVerifier.GetString2(-1142365659) & GetTextOne().Tag & CallerVerifier.GetString2(-1144253922))
+            TextNine.EditValue = TextThree.EditValue
+            DataAccess.ControlTypeName = CStr(CallerVerifier.GetString2(-1144209594) + MainMenuHelper.EditionName + CallerVerifier.GetString2(-1142365659) & TextOne.Tag & CallerVerifier.GetString2(-1144253922))
             ' The rate is read for the id in TextOne.Tag, and CalculateTotals needs it, so these
             ' two steps must stay in this order.
             _taxRate = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
@@ -137,36 +137,36 @@ Partial Public NotInheritable Class CodeGridForm2
         Try
             ' The two texts are converted by late binding using the current culture, so 3 and 12.5
             ' give 37.5. A non-numeric text throws, and the catch below fills TextTwo.
-            GetTextFive().Text = Convert.ToDecimal(Me.GetTextSix().Text * Me.GetTextSeven().Text)
+            TextFive.Text = Convert.ToDecimal(Me.TextSix.Text * Me.TextSeven.Text)
             ' Each part is rounded to 8 decimals before adding, so TextTwo can differ in the last
             ' places from a sum of the raw texts.
-            GetTextTwo().Text = AppHelper.ParseRoundedDecimal(GetTextFive().Text, 8) + AppHelper.ParseRoundedDecimal(GetTextThree().Text, 8) + AppHelper.ParseRoundedDecimal(GetTextFour().Text, 8)
+            TextTwo.Text = AppHelper.ParseRoundedDecimal(TextFive.Text, 8) + AppHelper.ParseRoundedDecimal(TextThree.Text, 8) + AppHelper.ParseRoundedDecimal(TextFour.Text, 8)
             ' Unlike TextTwo, this uses a different grid column's sum rather than TextThree.
-            Me.GetTextThirteen().EditValue = GridHelper.SumGridColumnRounded(GetDataGridView(), CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True) + GetTextFive().EditValue + GetTextFour().EditValue
+            Me.TextThirteen.EditValue = GridHelper.SumGridColumnRounded(DataGridView, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True) + TextFive.EditValue + TextFour.EditValue
             ' Grand total adds tax to TextThirteen, with _taxRate as a percentage: 200 at a rate
             ' of 20 gives 200 + 200 * 20 / 100 = 240. _taxRate must already be loaded when this
             ' runs.
-            _grandTotal = CDec(GetTextThirteen().EditValue + GetTextThirteen().EditValue * Me._taxRate / 100)
+            _grandTotal = CDec(TextThirteen.EditValue + TextThirteen.EditValue * Me._taxRate / 100)
         Catch
             ' On any failure, TextTwo gets a fixed text so an earlier total is not left on screen.
-            GetTextTwo().Text = CallerVerifier.GetString2(-1144099316)
+            TextTwo.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
     Public Sub CalculateSubtotals()
         Try
-            GetTextTwelve().Text = GetTextSix().Text
+            TextTwelve.Text = TextSix.Text
             ' Quantity times TextSeven. The spin is reset to 1.0 on each selection, so TextFifteen
             ' starts equal to TextSeven. A quantity of 2 and a price of 12.5 give 25.
-            GetTextFifteen().Text = AppHelper.ParseRoundedDecimal(GetSpinOne().Text, 8) * AppHelper.ParseRoundedDecimal(GetTextSeven().Text, 8)
+            TextFifteen.Text = AppHelper.ParseRoundedDecimal(SpinOne.Text, 8) * AppHelper.ParseRoundedDecimal(TextSeven.Text, 8)
             ' TextTwelve is a copy of TextSix, so this is TextSix times the quantity-scaled
             ' TextFifteen.
-            GetTextEleven().Text = Convert.ToDecimal(Me.GetTextTwelve().Text * Me.GetTextFifteen().Text)
-            GetTextTen().Text = AppHelper.ParseRoundedDecimal(GetSpinOne().Text, 8) * AppHelper.ParseRoundedDecimal(GetTextFour().Text, 8)
+            TextEleven.Text = Convert.ToDecimal(Me.TextTwelve.Text * Me.TextFifteen.Text)
+            TextTen.Text = AppHelper.ParseRoundedDecimal(SpinOne.Text, 8) * AppHelper.ParseRoundedDecimal(TextFour.Text, 8)
             ' Subtotal is TextEleven + TextNine + TextTen, each rounded to 8 decimals.
-            GetTextEight().Text = AppHelper.ParseRoundedDecimal(GetTextEleven().Text, 8) + AppHelper.ParseRoundedDecimal(GetTextNine().Text, 8) + AppHelper.ParseRoundedDecimal(GetTextTen().Text, 8)
+            TextEight.Text = AppHelper.ParseRoundedDecimal(TextEleven.Text, 8) + AppHelper.ParseRoundedDecimal(TextNine.Text, 8) + AppHelper.ParseRoundedDecimal(TextTen.Text, 8)
         Catch
             ' On any failure, TextEight gets a fixed text instead of a stale subtotal.
-            GetTextEight().Text = CallerVerifier.GetString2(-1144099316)
+            TextEight.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
     Private Sub LoadRecord()
@@ -190,12 +190,12 @@ Partial Public NotInheritable Class CodeGridForm2
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144099913), _selection)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144031158), _selection)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123118), CallerVerifier.GetString2(-1144211503), _selection)
-            GetDataGridView().OptionsView.ColumnAutoWidth = True
+            DataGridView.OptionsView.ColumnAutoWidth = True
             ' The grid is read-only. Rows cannot be edited, added or deleted here.
-            GetDataGridView().OptionsBehavior.Editable = False
-            GetDataGridView().OptionsBehavior.AllowDeleteRows = DefaultBoolean.False
-            GetDataGridView().OptionsBehavior.AllowAddRows = DefaultBoolean.False
-            GetDataGridView().OptionsView.NewItemRowPosition = NewItemRowPosition.None
+            DataGridView.OptionsBehavior.Editable = False
+            DataGridView.OptionsBehavior.AllowDeleteRows = DefaultBoolean.False
+            DataGridView.OptionsBehavior.AllowAddRows = DefaultBoolean.False
+            DataGridView.OptionsView.NewItemRowPosition = NewItemRowPosition.None
         Catch
         End Try
     End Sub
@@ -204,8 +204,8 @@ Partial Public NotInheritable Class CodeGridForm2
             _queryName = CallerVerifier.GetString2(-1142365243)
             ' The filter uses the LookupOne value only when it is valid. Otherwise a fixed filter
             ' is used.
-            If GridHelper.ValidateLookUpEdit(GetLookupOne(), String.Empty, False, False) Then
-                _filterValue = CStr(CallerVerifier.GetString2(-1144863558) & GetLookupOne().EditValue & CallerVerifier.GetString2(-1144100262))
+            If GridHelper.ValidateLookUpEdit(LookupOne, String.Empty, False, False) Then
+                _filterValue = CStr(CallerVerifier.GetString2(-1144863558) & LookupOne.EditValue & CallerVerifier.GetString2(-1144100262))
             Else
                 _filterValue = CallerVerifier.GetString2(-1142364963)
             End If
@@ -214,9 +214,9 @@ Partial Public NotInheritable Class CodeGridForm2
             GetDataGrid().DataSource = DataAccess2.FillDataTable(_dataTable, CallerVerifier.GetString2(-1144099859))
             ApplyCodeValues()
             ' Footer summaries use 2 decimals, while the computed totals keep 8.
-            GridHelper.AddFooterSummary(GetDataGridView(), CallerVerifier.GetString2(-1144010416), String.Empty, 2)
-            GridHelper.AddFooterSummary(GetDataGridView(), CallerVerifier.GetString2(-1144110079), String.Empty, 2)
-            GridHelper.AddFooterSummary(GetDataGridView(), CallerVerifier.GetString2(-1144113078), String.Empty, 2)
+            GridHelper.AddFooterSummary(DataGridView, CallerVerifier.GetString2(-1144010416), String.Empty, 2)
+            GridHelper.AddFooterSummary(DataGridView, CallerVerifier.GetString2(-1144110079), String.Empty, 2)
+            GridHelper.AddFooterSummary(DataGridView, CallerVerifier.GetString2(-1144113078), String.Empty, 2)
         Catch
         Finally
         End Try
@@ -229,12 +229,12 @@ Partial Public NotInheritable Class CodeGridForm2
             ' editor.
             Me.GetDataGrid().RepositoryItems.Add(_lookUpEditor)
             ' If the named column is absent, the exception skips the search lookup setup below.
-            Me.GetDataGridView().Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _lookUpEditor
+            Me.DataGridView.Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _lookUpEditor
 
             _searchLookUpEditor.Tag = CallerVerifier.GetString2(-1144889031) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144245995)
             GridHelper.BindSearchLookUpFromQuery(_searchLookUpEditor, _searchLookUpEditor.View, CStr(_searchLookUpEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
             Me.GetDataGrid().RepositoryItems.Add(_searchLookUpEditor)
-            Me.GetDataGridView().Columns(CallerVerifier.GetString2(-1144853677)).ColumnEdit = _searchLookUpEditor
+            Me.DataGridView.Columns(CallerVerifier.GetString2(-1144853677)).ColumnEdit = _searchLookUpEditor
             ' The popup always shows the find panel and an auto-filter row, for searching long
             ' lists.
             With _searchLookUpEditor.View

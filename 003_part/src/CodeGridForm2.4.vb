@@ -15,52 +15,52 @@ Partial Public NotInheritable Class CodeGridForm2
     Private Sub StyleGridColumns(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView)
         Try
             EnsureUnboundColumn()
-            GetDataGridView().Columns("uang_total").AppearanceCell.BackColor = Color.LemonChiffon
-            GetDataGridView().Columns("uang_lembur").AppearanceCell.BackColor = Color.LightCyan
-            GetDataGridView().Columns("id").Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
-            GetDataGridView().Columns("id").Visible = False
-            GetDataGridView().Columns("id_pegawai").Width = 80
-            GetDataGridView().Columns("pegawai").Width = 230
-            GetDataGridView().Columns("id_kehadiran").Width = 60
-            GetDataGridView().Columns("lama_lembur").Width = 55
-            GetDataGridView().Columns("total_tphp").Width = 60
-            GetDataGridView().Columns("tphp_harian").Width = 70
-            GetDataGridView().Columns("tphp_lembur").Width = 70
-            GetDataGridView().Columns("persen_lembur").Width = 40
-            GetDataGridView().Columns("uang_harian").Width = 70
-            GetDataGridView().Columns("uang_lembur").Width = 80
-            GetDataGridView().Columns("uang_total").Width = 80
-            GetDataGridView().Columns("uang_total").Width = 80
-            GetDataGridView().Columns("uang_lembur").Width = 80
-            GetDataGridView().Columns("lama_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("lama_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.DiscountPrecision.ToString
-            GetDataGridView().Columns("lama_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("total_tphp").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("total_tphp").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
-            GetDataGridView().Columns("total_tphp").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("tphp_harian").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("tphp_harian").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
-            GetDataGridView().Columns("tphp_harian").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("tphp_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("tphp_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
-            GetDataGridView().Columns("tphp_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("uang_harian").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("uang_harian").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
-            GetDataGridView().Columns("uang_harian").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("uang_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("uang_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
-            GetDataGridView().Columns("uang_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("uang_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
-            GetDataGridView().Columns("uang_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
-            GetDataGridView().Columns("uang_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-            GetDataGridView().Columns("persen_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("uang_total").AppearanceCell.BackColor = Color.LemonChiffon
+            DataGridView.Columns("uang_lembur").AppearanceCell.BackColor = Color.LightCyan
+            DataGridView.Columns("id").Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
+            DataGridView.Columns("id").Visible = False
+            DataGridView.Columns("id_pegawai").Width = 80
+            DataGridView.Columns("pegawai").Width = 230
+            DataGridView.Columns("id_kehadiran").Width = 60
+            DataGridView.Columns("lama_lembur").Width = 55
+            DataGridView.Columns("total_tphp").Width = 60
+            DataGridView.Columns("tphp_harian").Width = 70
+            DataGridView.Columns("tphp_lembur").Width = 70
+            DataGridView.Columns("persen_lembur").Width = 40
+            DataGridView.Columns("uang_harian").Width = 70
+            DataGridView.Columns("uang_lembur").Width = 80
+            DataGridView.Columns("uang_total").Width = 80
+            DataGridView.Columns("uang_total").Width = 80
+            DataGridView.Columns("uang_lembur").Width = 80
+            DataGridView.Columns("lama_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("lama_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.DiscountPrecision.ToString
+            DataGridView.Columns("lama_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("total_tphp").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("total_tphp").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
+            DataGridView.Columns("total_tphp").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("tphp_harian").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("tphp_harian").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
+            DataGridView.Columns("tphp_harian").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("tphp_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("tphp_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
+            DataGridView.Columns("tphp_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("uang_harian").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("uang_harian").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
+            DataGridView.Columns("uang_harian").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("uang_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("uang_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
+            DataGridView.Columns("uang_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("uang_lembur").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Custom
+            DataGridView.Columns("uang_lembur").DisplayFormat.FormatString = "Rp " + FormLauncher.ColorSchemeIndex.ToString
+            DataGridView.Columns("uang_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataGridView.Columns("persen_lembur").AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub EnsureUnboundColumn()
         Try
-            If GetDataGridView().Columns("uang_total") IsNot Nothing Then Exit Sub
+            If DataGridView.Columns("uang_total") IsNot Nothing Then Exit Sub
             Dim oColumn As New DevExpress.XtraGrid.Columns.GridColumn
             oColumn = New DevExpress.XtraGrid.Columns.GridColumn
             oColumn.FieldName = "uang_total"
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class CodeGridForm2
             oColumn.OptionsColumn.AllowEdit = False
             oColumn.VisibleIndex = 13
             oColumn.OptionsColumn.ShowInCustomizationForm = False
-            GetDataGridView().Columns.Add(oColumn)
+            DataGridView.Columns.Add(oColumn)
         Catch ex As Exception
         End Try
     End Sub
@@ -83,13 +83,13 @@ Partial Public NotInheritable Class CodeGridForm2
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             Dim i As Integer
-            Dim oTPHPHarian As DevExpress.XtraGrid.Columns.GridColumn = GetDataGridView().Columns.ColumnByFieldName("lama_lembur")
-            Dim oJamKerja As DevExpress.XtraGrid.Columns.GridColumn = GetDataGridView().Columns.ColumnByFieldName("jam_kerja")
+            Dim oTPHPHarian As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("lama_lembur")
+            Dim oJamKerja As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("jam_kerja")
             Dim driverData As Decimal
             GetDataGrid().BeginUpdate()
-            For i = 0 To GetDataGridView().DataRowCount - 1
-                driverData = AppHelper.ParseRoundedDecimal(GetDataGridView().GetRowCellValue(i, oJamKerja), 8) * paraPersen
-                GetDataGridView().SetRowCellValue(i, oTPHPHarian, driverData)
+            For i = 0 To DataGridView.DataRowCount - 1
+                driverData = AppHelper.ParseRoundedDecimal(DataGridView.GetRowCellValue(i, oJamKerja), 8) * paraPersen
+                DataGridView.SetRowCellValue(i, oTPHPHarian, driverData)
             Next
         Catch ex As Exception
         Finally
@@ -103,13 +103,13 @@ Partial Public NotInheritable Class CodeGridForm2
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             Dim i As Integer
-            Dim oTPHPLembur As DevExpress.XtraGrid.Columns.GridColumn = GetDataGridView().Columns.ColumnByFieldName("uang_lembur")
-            Dim oLamaLembur As DevExpress.XtraGrid.Columns.GridColumn = GetDataGridView().Columns.ColumnByFieldName("id_pegawai")
+            Dim oTPHPLembur As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("uang_lembur")
+            Dim oLamaLembur As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("id_pegawai")
             Dim driverData As Integer
             GetDataGrid().BeginUpdate()
-            For i = 0 To GetDataGridView().DataRowCount - 1
-                driverData = CInt(GetDataGridView().GetRowCellValue(i, oLamaLembur))
-                GetDataGridView().SetRowCellValue(i, oTPHPLembur, ExportHelper.ReadDecimalForId(driverData))
+            For i = 0 To DataGridView.DataRowCount - 1
+                driverData = CInt(DataGridView.GetRowCellValue(i, oLamaLembur))
+                DataGridView.SetRowCellValue(i, oTPHPLembur, ExportHelper.ReadDecimalForId(driverData))
             Next
         Catch ex As Exception
         Finally
@@ -135,18 +135,18 @@ Partial Public NotInheritable Class CodeGridForm2
             Dim oPar01 As Decimal = 0
             Dim oPar02 As Decimal = 0
             Dim oPar03 As Decimal = 0
-            oPar01 = AppHelper.ParseRoundedDecimal(GetDataGridView().GetRowCellValue(rowHandle, GetDataGridView().Columns("lama_lembur")), 8) * AppHelper.ParseRoundedDecimal(GetDataGridView().GetRowCellValue(rowHandle, GetDataGridView().Columns("total_tphp")), 8)
-            oPar02 = oPar01 * (AppHelper.ParseRoundedDecimal(GetDataGridView().GetRowCellValue(rowHandle, GetDataGridView().Columns("persen_lembur")), 8) / CDec(100))
+            oPar01 = AppHelper.ParseRoundedDecimal(DataGridView.GetRowCellValue(rowHandle, DataGridView.Columns("lama_lembur")), 8) * AppHelper.ParseRoundedDecimal(DataGridView.GetRowCellValue(rowHandle, DataGridView.Columns("total_tphp")), 8)
+            oPar02 = oPar01 * (AppHelper.ParseRoundedDecimal(DataGridView.GetRowCellValue(rowHandle, DataGridView.Columns("persen_lembur")), 8) / CDec(100))
             oPar03 = oPar01 + oPar02
             _isDirty = True
-            GetDataGridView().SetRowCellValue(rowHandle, GetDataGridView().Columns("tphp_lembur"), oPar01)
+            DataGridView.SetRowCellValue(rowHandle, DataGridView.Columns("tphp_lembur"), oPar01)
             _isDirty = True
-            GetDataGridView().SetRowCellValue(rowHandle, GetDataGridView().Columns("uang_harian"), oPar02)
+            DataGridView.SetRowCellValue(rowHandle, DataGridView.Columns("uang_harian"), oPar02)
             _isDirty = True
-            GetDataGridView().SetRowCellValue(rowHandle, GetDataGridView().Columns("uang_lembur"), oPar03)
+            DataGridView.SetRowCellValue(rowHandle, DataGridView.Columns("uang_lembur"), oPar03)
         Catch ex As Exception
         Finally
-            GetTextNine().EditValue = GridHelper.SumGridColumnRounded(GetDataGridView(), "uang_lembur", String.Empty, String.Empty, True)
+            TextNine.EditValue = GridHelper.SumGridColumnRounded(DataGridView, "uang_lembur", String.Empty, String.Empty, True)
         End Try
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class CodeGridForm2
     End Sub
 
     Private Sub OpenDetailsForFocusedRow(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetDataGridView().GetRowCellValue(GetDataGridView().FocusedRowHandle, GetDataGridView().Columns("id_pegawai")) IsNot DBNull.Value Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetDataGridView().GetRowCellValue(GetDataGridView().FocusedRowHandle, GetDataGridView().Columns("id_pegawai"))), GetDataGrid(), String.Empty, Nothing, False, Nothing, GetDataGridView(), Nothing, Nothing)
+        If DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns("id_pegawai")) IsNot DBNull.Value Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns("id_pegawai"))), GetDataGrid(), String.Empty, Nothing, False, Nothing, DataGridView, Nothing, Nothing)
     End Sub
 
     Private Sub OnDetailsClick(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -170,20 +170,20 @@ Partial Public NotInheritable Class CodeGridForm2
 
     Private Sub OnGenerateCodeClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetLookupThree(), String.Empty, False, False) Then
-                GetLookupFour().EditValue = DataAccess2.ExecuteScalarInt("SELECT pegawai.nama FROM pegawai " + Replace(Convert.ToString(GetLookupThree().EditValue), "'", "''") + "'")
-            Else : GetLookupFour().EditValue = 0
+            If GridHelper.ValidateSearchLookUpEdit(LookupThree, String.Empty, False, False) Then
+                LookupFour.EditValue = DataAccess2.ExecuteScalarInt("SELECT pegawai.nama FROM pegawai " + Replace(Convert.ToString(LookupThree.EditValue), "'", "''") + "'")
+            Else : LookupFour.EditValue = 0
             End If
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub OnTagInfoClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextOne().Tag > 0 Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetTextOne().Tag), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If TextOne.Tag > 0 Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(TextOne.Tag), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
     End Sub
 
     Private Sub OnShowLookupClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GridHelper.ValidateSearchLookUpEdit(GetLookupOne(), String.Empty, False, False) Then FormLauncher.OpenGridEditor(Me, CInt(GetLookupOne().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateSearchLookUpEdit(LookupOne, String.Empty, False, False) Then FormLauncher.OpenGridEditor(Me, CInt(LookupOne.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
     End Sub
 
 #End Region

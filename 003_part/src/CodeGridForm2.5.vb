@@ -59,11 +59,11 @@ Partial Public NotInheritable Class CodeGridForm2
                     sqlCmd.Transaction = SqlTrans
 
                     Try
-                        sQuery = CallerVerifier.GetString2(-1144355073) & GetLookupThree().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1144355073) & LookupThree.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = sQuery
                         TaxSourseId = sqlCmd.ExecuteScalar
                         If TaxSourseId = 0 Then
-                            TaxSourseId = GetLookupThree().EditValue
+                            TaxSourseId = LookupThree.EditValue
                         End If
                         sQuery = CallerVerifier.GetString2(-1144355187) & TaxSourseId.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = sQuery
@@ -77,31 +77,31 @@ Partial Public NotInheritable Class CodeGridForm2
                             Under_Num = sqlCmd.ExecuteScalar
                             Under_Num += 1
                         End If
-                        sQuery = CallerVerifier.GetString2(-1142364452) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & GetLookupThree().EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & GetLookupOne().EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(GetTextThirteen().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextTwelve().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextEleven().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextTen().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextNine().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextEight().EditValue) & CallerVerifier.GetString2(-1144066343) & GetLookupSix().EditValue & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1142364452) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & LookupThree.EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & LookupOne.EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(TextThirteen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextTwelve.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextEleven.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextTen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextNine.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextEight.EditValue) & CallerVerifier.GetString2(-1144066343) & LookupSix.EditValue & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = sQuery
                         sqlCmd.ExecuteScalar()
                         sqlCmd.CommandText = CallerVerifier.GetString2(-1144354481)
                         _firstId = sqlCmd.ExecuteScalar
                         If _firstId > 0 Then
-                            sQuery = CallerVerifier.GetString2(-1142364178) & _firstId.ToString & CallerVerifier.GetString2(-1144066343) & GetTextOne().Tag
-                            lookupQuery = CallerVerifier.GetString2(-1142364323) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            sQuery = CallerVerifier.GetString2(-1142364178) & _firstId.ToString & CallerVerifier.GetString2(-1144066343) & TextOne.Tag
+                            lookupQuery = CallerVerifier.GetString2(-1142364323) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                             sqlCmd.CommandText = lookupQuery
                             _lookupText = sqlCmd.ExecuteScalar
                             sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_lookupText) & CallerVerifier.GetString2(-1144101247)
-                            lookupQuery = CallerVerifier.GetString2(-1143434430) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            lookupQuery = CallerVerifier.GetString2(-1143434430) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                             sqlCmd.CommandText = lookupQuery
                             _resultCode = sqlCmd.ExecuteScalar
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & _resultCode.ToString
-                            lookupQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            lookupQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                             sqlCmd.CommandText = lookupQuery
                             taxRate = sqlCmd.ExecuteScalar
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(taxRate)
-                            sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetSpinOne().EditValue)
-                            _maximum = GetTextFourteen().EditValue
+                            sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(SpinOne.EditValue)
+                            _maximum = TextFourteen.EditValue
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_maximum)
                             _minimum = _maximum + _maximum * taxRate / 100
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_minimum)
-                            _minimum = Math.Round(_maximum * GetSpinOne().EditValue, FormLauncher.ColorSchemeIndex)
+                            _minimum = Math.Round(_maximum * SpinOne.EditValue, FormLauncher.ColorSchemeIndex)
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_minimum)
                             _maximum = Math.Round(_minimum * taxRate / 100, FormLauncher.ColorSchemeIndex)
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_maximum)
@@ -109,21 +109,21 @@ Partial Public NotInheritable Class CodeGridForm2
                             sQuery &= CallerVerifier.GetString2(-1142364392)
                             sqlCmd.CommandText = sQuery
                             sqlCmd.ExecuteNonQuery()
-                            If GetLookupFour().EditValue <> 3 Then
-                                sQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1142363926) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            If LookupFour.EditValue <> 3 Then
+                                sQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1142363926) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                                 SqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sQuery, True)
                                 If SqlReader.HasRows Then
                                     SqlReader.Read()
                                     SetErr_Txt = String.Empty
-                                    enteredPrice = GetTextFourteen().EditValue
+                                    enteredPrice = TextFourteen.EditValue
                                     taxRate = SqlReader.Item(CallerVerifier.GetString2(-1144125052))
                                     basePrice = SqlReader.Item(CallerVerifier.GetString2(-1144232832))
                                     price2 = SqlReader.Item(CallerVerifier.GetString2(-1144232732))
                                     price3 = SqlReader.Item(CallerVerifier.GetString2(-1144232197))
                                     ps = False
-                                    If GetLookupFour().EditValue = 1 Then
+                                    If LookupFour.EditValue = 1 Then
                                         basePrice = enteredPrice
-                                    ElseIf GetLookupFour().EditValue = 2 Then
+                                    ElseIf LookupFour.EditValue = 2 Then
                                         If enteredPrice > basePrice Then
                                             basePrice = enteredPrice
                                         Else
@@ -147,14 +147,14 @@ Partial Public NotInheritable Class CodeGridForm2
                                             Dim TmpPrice3 As Decimal = Math.Round(price3 + price3 * taxRate / 100, FormLauncher.QuantityPrecision)
                                             Str &= CallerVerifier.GetString2(-1144273224) & AppHelper.NormalizeDecimalPoint(price3) & CallerVerifier.GetString2(-1144273276) & AppHelper.NormalizeDecimalPoint(TmpPrice3)
                                         End If
-                                        Str += CallerVerifier.GetString2(-1144132016) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                                        Str += CallerVerifier.GetString2(-1144132016) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                                         sqlCmd.CommandText = Str
                                         sqlCmd.ExecuteNonQuery()
                                     End If
                                 End If
                             End If
                             If In_Exit Then
-                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & GetLookupThree().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & LookupThree.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                                 sqlCmd.CommandText = sQuery
                                 sqlCmd.ExecuteNonQuery()
                             End If
@@ -163,11 +163,11 @@ Partial Public NotInheritable Class CodeGridForm2
                             Exit Sub
                         End If
 
-                        sQuery = CallerVerifier.GetString2(-1144355073) & GetLookupTwo().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1144355073) & LookupTwo.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = sQuery
                         TaxSourseId = sqlCmd.ExecuteScalar
                         If TaxSourseId = 0 Then
-                            TaxSourseId = GetLookupTwo().EditValue
+                            TaxSourseId = LookupTwo.EditValue
                         End If
                         sQuery = CallerVerifier.GetString2(-1144355187) & TaxSourseId.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = sQuery
@@ -181,30 +181,30 @@ Partial Public NotInheritable Class CodeGridForm2
                             Under_Num = sqlCmd.ExecuteScalar
                             Under_Num += 1
                         End If
-                        sQuery = CallerVerifier.GetString2(-1142363531) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & GetLookupTwo().EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & GetLookupOne().EditValue.ToString & CallerVerifier.GetString2(-1144066343) & GetLookupFive().EditValue & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1142363531) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & LookupTwo.EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & LookupOne.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & LookupFive.EditValue & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = sQuery
                         sqlCmd.ExecuteScalar()
                         sqlCmd.CommandText = CallerVerifier.GetString2(-1144354481)
                         _maxCount = sqlCmd.ExecuteScalar
                         If _maxCount > 0 Then
-                            For i = 0 To GetDataGridView().DataRowCount - 1
-                                sQuery = CallerVerifier.GetString2(-1143767166) & _maxCount.ToString & CallerVerifier.GetString2(-1144066343) & GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144853677)))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
-                                sQuery += CallerVerifier.GetString2(-1144066343) & GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144212466)))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144125052))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144126548))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144110079))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144295311))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144863899))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144010416))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144113078))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
+                            For i = 0 To DataGridView.DataRowCount - 1
+                                sQuery = CallerVerifier.GetString2(-1143767166) & _maxCount.ToString & CallerVerifier.GetString2(-1144066343) & DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144853677)))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
+                                sQuery += CallerVerifier.GetString2(-1144066343) & DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144212466)))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144125052))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144126548))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144110079))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144295311))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144863899))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144010416))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144113078))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(DataGridView.GetRowCellValue(i, DataGridView.Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
                                 sQuery &= CallerVerifier.GetString2(-1142364392)
                                 sqlCmd.CommandText = sQuery
                                 sqlCmd.ExecuteNonQuery()
                             Next
                             If In_Exit Then
-                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & GetLookupTwo().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & LookupTwo.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                                 sqlCmd.CommandText = sQuery
                                 sqlCmd.ExecuteNonQuery()
                             End If
@@ -261,8 +261,8 @@ Partial Public NotInheritable Class CodeGridForm2
                         sqlCmd.CommandText = sQuery
                         sqlCmd.ExecuteNonQuery()
                         SqlTrans.Commit()
-                        GetButtonTwo().Visible = True
-                        GetButtonThree().Visible = True
+                        ButtonTwo.Visible = True
+                        ButtonThree.Visible = True
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142363315)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Catch ex As Exception
                         SqlTrans.Rollback()
@@ -280,11 +280,11 @@ Partial Public NotInheritable Class CodeGridForm2
                     oleCmd.Connection = AccessConn
                     oleCmd.Transaction = AccessTrans
                     Try
-                        sQuery = CallerVerifier.GetString2(-1144349925) & GetLookupThree().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1144349925) & LookupThree.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         oleCmd.CommandText = sQuery
                         TaxSourseId = oleCmd.ExecuteScalar
                         If TaxSourseId = 0 Then
-                            TaxSourseId = GetLookupThree().EditValue
+                            TaxSourseId = LookupThree.EditValue
                         End If
                         sQuery = CallerVerifier.GetString2(-1144509307) & TaxSourseId.ToString & CallerVerifier.GetString2(-1144100262)
                         oleCmd.CommandText = sQuery
@@ -298,31 +298,31 @@ Partial Public NotInheritable Class CodeGridForm2
                             Under_Num = oleCmd.ExecuteScalar
                             Under_Num += 1
                         End If
-                        sQuery = CallerVerifier.GetString2(-1142363372) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & GetLookupThree().EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & GetLookupOne().EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(GetTextThirteen().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextTwelve().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextEleven().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextTen().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextNine().EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetTextEight().EditValue) & CallerVerifier.GetString2(-1144066343) & GetLookupSix().EditValue & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1142363372) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & LookupThree.EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & LookupOne.EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(TextThirteen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextTwelve.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextEleven.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextTen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextNine.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextEight.EditValue) & CallerVerifier.GetString2(-1144066343) & LookupSix.EditValue & CallerVerifier.GetString2(-1144100262)
                         oleCmd.CommandText = sQuery
                         oleCmd.ExecuteScalar()
                         oleCmd.CommandText = CallerVerifier.GetString2(-1144349263)
                         _firstId = oleCmd.ExecuteScalar
                         If _firstId > 0 Then
-                            sQuery = CallerVerifier.GetString2(-1142364178) & _firstId.ToString & CallerVerifier.GetString2(-1144066343) & GetTextOne().Tag
-                            lookupQuery = CallerVerifier.GetString2(-1142363081) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            sQuery = CallerVerifier.GetString2(-1142364178) & _firstId.ToString & CallerVerifier.GetString2(-1144066343) & TextOne.Tag
+                            lookupQuery = CallerVerifier.GetString2(-1142363081) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                             oleCmd.CommandText = lookupQuery
                             _lookupText = oleCmd.ExecuteScalar
                             sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_lookupText) & CallerVerifier.GetString2(-1144101247)
-                            lookupQuery = CallerVerifier.GetString2(-1142362687) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            lookupQuery = CallerVerifier.GetString2(-1142362687) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                             oleCmd.CommandText = lookupQuery
                             _resultCode = oleCmd.ExecuteScalar
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & _resultCode.ToString
-                            lookupQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            lookupQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                             oleCmd.CommandText = lookupQuery
                             oleTaxRate = oleCmd.ExecuteScalar
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(oleTaxRate)
-                            sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetSpinOne().EditValue)
-                            _maximum = GetTextFourteen().EditValue
+                            sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(SpinOne.EditValue)
+                            _maximum = TextFourteen.EditValue
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_maximum)
                             _minimum = _maximum + _maximum * oleTaxRate / 100
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_minimum)
-                            _minimum = Math.Round(_maximum * GetSpinOne().EditValue, FormLauncher.ColorSchemeIndex)
+                            _minimum = Math.Round(_maximum * SpinOne.EditValue, FormLauncher.ColorSchemeIndex)
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_minimum)
                             _maximum = Math.Round(_minimum * oleTaxRate / 100, FormLauncher.ColorSchemeIndex)
                             sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_maximum)
@@ -331,21 +331,21 @@ Partial Public NotInheritable Class CodeGridForm2
                             oleCmd.CommandText = sQuery
                             oleCmd.ExecuteNonQuery()
 
-                            If GetLookupFour().EditValue <> 3 Then
-                                sQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1142363926) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                            If LookupFour.EditValue <> 3 Then
+                                sQuery = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1142363926) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                                 OleDbReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sQuery, True)
                                 If OleDbReader.HasRows Then
                                     OleDbReader.Read()
                                     oleErrText = String.Empty
-                                    oleEnteredPrice = GetTextFourteen().EditValue
+                                    oleEnteredPrice = TextFourteen.EditValue
                                     oleTaxRate = OleDbReader.Item(CallerVerifier.GetString2(-1144125052))
                                     oleBasePrice = OleDbReader.Item(CallerVerifier.GetString2(-1144232832))
                                     olePrice2 = OleDbReader.Item(CallerVerifier.GetString2(-1144232732))
                                     olePrice3 = OleDbReader.Item(CallerVerifier.GetString2(-1144232197))
                                     qw = False
-                                    If GetLookupFour().EditValue = 1 Then
+                                    If LookupFour.EditValue = 1 Then
                                         oleBasePrice = oleEnteredPrice
-                                    ElseIf GetLookupFour().EditValue = 2 Then
+                                    ElseIf LookupFour.EditValue = 2 Then
                                         If oleEnteredPrice > oleBasePrice Then
                                             oleBasePrice = oleEnteredPrice
                                         Else
@@ -369,14 +369,14 @@ Partial Public NotInheritable Class CodeGridForm2
                                             Dim TmpPrice3 As Decimal = Math.Round(olePrice3 + olePrice3 * oleTaxRate / 100, FormLauncher.QuantityPrecision)
                                             oleStr &= CallerVerifier.GetString2(-1144273224) & AppHelper.NormalizeDecimalPoint(olePrice3) & CallerVerifier.GetString2(-1144273276) & AppHelper.NormalizeDecimalPoint(TmpPrice3)
                                         End If
-                                        oleStr += CallerVerifier.GetString2(-1144132016) & GetTextOne().Tag & CallerVerifier.GetString2(-1144100262)
+                                        oleStr += CallerVerifier.GetString2(-1144132016) & TextOne.Tag & CallerVerifier.GetString2(-1144100262)
                                         oleCmd.CommandText = oleStr
                                         oleCmd.ExecuteNonQuery()
                                     End If
                                 End If
                             End If
                             If In_Exit Then
-                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & GetLookupThree().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & LookupThree.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                                 oleCmd.CommandText = sQuery
                                 oleCmd.ExecuteNonQuery()
                             End If
@@ -385,11 +385,11 @@ Partial Public NotInheritable Class CodeGridForm2
                             Exit Sub
                         End If
 
-                        sQuery = CallerVerifier.GetString2(-1144349925) & GetLookupTwo().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1144349925) & LookupTwo.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         oleCmd.CommandText = sQuery
                         TaxSourseId = oleCmd.ExecuteScalar
                         If TaxSourseId = 0 Then
-                            TaxSourseId = GetLookupTwo().EditValue
+                            TaxSourseId = LookupTwo.EditValue
                         End If
                         sQuery = CallerVerifier.GetString2(-1144509307) & TaxSourseId.ToString & CallerVerifier.GetString2(-1144100262)
                         oleCmd.CommandText = sQuery
@@ -403,30 +403,30 @@ Partial Public NotInheritable Class CodeGridForm2
                             Under_Num = oleCmd.ExecuteScalar
                             Under_Num += 1
                         End If
-                        sQuery = CallerVerifier.GetString2(-1142362739) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & GetLookupTwo().EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & GetLookupOne().EditValue.ToString & CallerVerifier.GetString2(-1144066343) & GetLookupFive().EditValue & CallerVerifier.GetString2(-1144100262)
+                        sQuery = CallerVerifier.GetString2(-1142362739) & _pageIndex.ToString & CallerVerifier.GetString2(-1144066343) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & LookupTwo.EditValue & CallerVerifier.GetString2(-1144185606) & Bud & CallerVerifier.GetString2(-1144016215) & Under_Num.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText & CallerVerifier.GetString2(-1144016215) & LookupOne.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & LookupFive.EditValue & CallerVerifier.GetString2(-1144100262)
                         oleCmd.CommandText = sQuery
                         oleCmd.ExecuteScalar()
                         oleCmd.CommandText = CallerVerifier.GetString2(-1144349263)
                         _maxCount = oleCmd.ExecuteScalar
                         If _maxCount > 0 Then
-                            For j = 0 To GetDataGridView().DataRowCount - 1
-                                sQuery = CallerVerifier.GetString2(-1143767166) & _maxCount.ToString & CallerVerifier.GetString2(-1144066343) & GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144853677)))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
-                                sQuery += CallerVerifier.GetString2(-1144066343) & GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144212466)))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144125052))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144126548))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144110079))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144295311))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144863899))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144010416))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144113078))))
-                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetDataGridView().GetRowCellValue(j, GetDataGridView().Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
+                            For j = 0 To DataGridView.DataRowCount - 1
+                                sQuery = CallerVerifier.GetString2(-1143767166) & _maxCount.ToString & CallerVerifier.GetString2(-1144066343) & DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144853677)))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
+                                sQuery += CallerVerifier.GetString2(-1144066343) & DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144212466)))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144125052))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144126548))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144110079))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144295311))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144863899))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144010416))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144113078))))
+                                sQuery = sQuery & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(DataGridView.GetRowCellValue(j, DataGridView.Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
                                 sQuery &= CallerVerifier.GetString2(-1142364392)
                                 oleCmd.CommandText = sQuery
                                 oleCmd.ExecuteNonQuery()
                             Next
                             If In_Exit Then
-                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & GetLookupTwo().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                                sQuery = CallerVerifier.GetString2(-1144510890) & Under_Num.ToString & CallerVerifier.GetString2(-1144354543) & LookupTwo.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                                 oleCmd.CommandText = sQuery
                                 oleCmd.ExecuteNonQuery()
                             End If
@@ -483,8 +483,8 @@ Partial Public NotInheritable Class CodeGridForm2
                         oleCmd.CommandText = sQuery
                         oleCmd.ExecuteNonQuery()
                         AccessTrans.Commit()
-                        GetButtonTwo().Visible = True
-                        GetButtonThree().Visible = True
+                        ButtonTwo.Visible = True
+                        ButtonThree.Visible = True
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142363315)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Catch ex As Exception
                         AccessTrans.Rollback()

@@ -18,54 +18,54 @@ Partial Public NotInheritable Class CodeGridForm2
         Try
             ValidateInput = False
 
-            If GridHelper.ValidateSearchLookUpEdit(GetLookupOne(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(LookupOne, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362874)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            If GridHelper.ValidateSearchLookUpEdit(GetLookupThree(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(LookupThree, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362429)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
 
-            If GridHelper.ValidateSearchLookUpEdit(GetLookupTwo(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(LookupTwo, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362522)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
             ' The Tag holds the agent id and must be set before the id is used in the two queries
             ' below.
-            If GetTextOne().Tag = 0 Then
+            If TextOne.Tag = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362597)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            If GridHelper.ValidateSearchLookUpEdit(GetLookupSix(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(LookupSix, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362158)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            If GridHelper.ValidateSearchLookUpEdit(GetLookupFive(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(LookupFive, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362243)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
 
             ' Both queries take the agent id from the Tag, and a zero result from either one
             ' blocks the save.
-            _resultCode = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144225717) & CInt(GetTextOne().Tag).ToString() & CallerVerifier.GetString2(-1144100262))
+            _resultCode = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144225717) & CInt(TextOne.Tag).ToString() & CallerVerifier.GetString2(-1144100262))
             If _resultCode = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362342)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            _resultCode = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142362109) & CInt(GetTextOne().Tag).ToString() & CallerVerifier.GetString2(-1144100262))
+            _resultCode = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142362109) & CInt(TextOne.Tag).ToString() & CallerVerifier.GetString2(-1144100262))
             If _resultCode = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142361601)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
 
             ' The invoice needs at least one product row.
-            If GetDataGridView().DataRowCount = 0 Then
+            If DataGridView.DataRowCount = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142361364)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
             ' An EditValue of zero means no payment method is selected.
-            If GetLookupFour().EditValue = 0 Then
+            If LookupFour.EditValue = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142361491)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
@@ -111,10 +111,10 @@ Partial Public NotInheritable Class CodeGridForm2
             Dim leksa As Integer = 0
             Dim cv_exist_s As Decimal
             Dim cv_exist_a As Decimal
-            For i = 0 To GetDataGridView().DataRowCount - 1
-                cv_exist_s = ExportHelper.ReadDecimalForId(CInt(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611)))))
+            For i = 0 To DataGridView.DataRowCount - 1
+                cv_exist_s = ExportHelper.ReadDecimalForId(CInt(DataGridView.GetRowCellValue(i, DataGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611)))))
                 ' The row's quantity is rounded to 8 decimal places before it is compared.
-                cv_exist_a = AppHelper.ParseRoundedDecimal(GetDataGridView().GetRowCellValue(i, GetDataGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))), 8)
+                cv_exist_a = AppHelper.ParseRoundedDecimal(DataGridView.GetRowCellValue(i, DataGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))), 8)
 
                 ' For example, a balance of 5 and a quantity of 7.5 gives -2.5 and is counted. A
                 ' result of exactly 0 is not counted.
@@ -141,12 +141,12 @@ Partial Public NotInheritable Class CodeGridForm2
 
     Private Sub HandleLookupOpen(sender As Object, e As EventArgs)
         ' The editor opens only when the first lookup holds a valid selection.
-        If GridHelper.ValidateSearchLookUpEdit(GetLookupOne(), String.Empty, False, False) = True Then FormLauncher.OpenGridEditor(Me, CInt(GetLookupOne().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateSearchLookUpEdit(LookupOne, String.Empty, False, False) = True Then FormLauncher.OpenGridEditor(Me, CInt(LookupOne.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
     End Sub
 
     Private Sub HandleTagOpen(sender As Object, e As EventArgs)
         ' A Tag of 0 means no agent is set, so nothing opens.
-        If GetTextOne().Tag > 0 Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetTextOne().Tag), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If TextOne.Tag > 0 Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(TextOne.Tag), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
     End Sub
 #End Region
 End Class

@@ -8,25 +8,25 @@ Partial Public NotInheritable Class CoinCounterForm
     ''' counter number, so check the event wiring before reusing a handler for another counter.
     ''' </summary>
     Private Sub IncrementSpinEdit1(sender As Object, e As EventArgs)
-        With GetSpinEdit08()
+        With SpinEdit08
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementSpinEdit2(sender As Object, e As EventArgs)
-        With GetSpinEdit09()
+        With SpinEdit09
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementSpinEdit3(sender As Object, e As EventArgs)
-        With GetSpinEdit10()
+        With spinEdit10
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementSpinEdit4(sender As Object, e As EventArgs)
-        With GetSpinEdit11()
+        With spinEdit11
             .EditValue = .EditValue + 1
         End With
     End Sub
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class CoinCounterForm
                 ' The counter control itself is passed in, together with its current value
                 ' converted to Decimal. If the value cannot be converted, CDec throws and no
                 ' window opens.
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit01(), CDec(GetSpinEdit01().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit01, CDec(SpinEdit01.EditValue), Nothing, False, False)
                 ' As an owned form, the entry window stays in front of this form, minimizes with
                 ' it and closes when it closes.
                 AddOwnedForm(entryForm)
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail2(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit02(), CDec(GetSpinEdit02().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit02, CDec(SpinEdit02.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail3(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit03(), CDec(GetSpinEdit03().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit03, CDec(SpinEdit03.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail4(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit04(), CDec(GetSpinEdit04().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit04, CDec(SpinEdit04.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail5(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit05(), CDec(GetSpinEdit05().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit05, CDec(SpinEdit05.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail6(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit06(), CDec(GetSpinEdit06().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit06, CDec(SpinEdit06.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail7(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit07(), CDec(GetSpinEdit07().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit07, CDec(SpinEdit07.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail8(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit08(), CDec(GetSpinEdit08().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit08, CDec(SpinEdit08.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail9(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit09(), CDec(GetSpinEdit09().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, SpinEdit09, CDec(SpinEdit09.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail10(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit10(), CDec(GetSpinEdit10().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, spinEdit10, CDec(spinEdit10.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class CoinCounterForm
     Private Sub OpenSpinDetail11(sender As Object, e As EventArgs)
         Try
             If (FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144313509))) = False Then
-                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, GetSpinEdit11(), CDec(GetSpinEdit11().EditValue), Nothing, False, False)
+                Dim entryForm As New NumberEntryForm(CallerVerifier.GetString2(-1144272835), 0, String.Empty, CallerVerifier.GetString2(-1144272876), 0, spinEdit11, CDec(spinEdit11.EditValue), Nothing, False, False)
                 AddOwnedForm(entryForm)
                 entryForm.Show()
             End If

@@ -433,7 +433,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Private Sub ShowAndSyncText(sender As Object, e As EventArgs)
         AppHost.AppHost.GetMainForm().Show()
-        ServiceRegistry.GetSlot40().GetSearchTextBox().Text = GetSourceTextEdit().Text
+        ServiceRegistry.GetSlot40().GetSearchTextBox().Text = sourceTextEdit.Text
     End Sub
 
 End Class

@@ -158,7 +158,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563843))
-					xlWT.WriteString(GetEmailBox().EditValue)
+					xlWT.WriteString(EmailBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -170,7 +170,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563864))
-					xlWT.WriteString(GetPhoneBox().EditValue)
+					xlWT.WriteString(PhoneBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -182,7 +182,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563814))
-					xlWT.WriteString(GetAddressBox().EditValue)
+					xlWT.WriteString(AddressBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -194,7 +194,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563814))
-					xlWT.WriteString(GetAddressBox().EditValue)
+					xlWT.WriteString(AddressBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -206,7 +206,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563785))
-					xlWT.WriteString(GetNameBox().EditValue)
+					xlWT.WriteString(NameBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -314,7 +314,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563406))
-					xlWT.WriteString(GetCommentBox().EditValue)
+					xlWT.WriteString(CommentBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -326,7 +326,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563422))
-					xlWT.WriteString(GetTitleBox().EditValue)
+					xlWT.WriteString(TitleBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -338,13 +338,13 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563362))
-					xlWT.WriteString(GetNotesBox().EditValue)
+					xlWT.WriteString(NotesBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143564250))
-					xlWT.WriteString(GetSearchBox().EditValue)
+					xlWT.WriteString(SearchBox.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try

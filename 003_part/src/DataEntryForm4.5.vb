@@ -53,8 +53,8 @@ Partial Public Class DataEntryForm4
                 istemp = String.Empty
                 _intListThree.Clear()
                 sorgu = CallerVerifier.GetString2(-1143600641) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355650), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600676) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355741), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600712)
-                If GridHelper.ValidateLookUpEdit(GetLookUp34(), String.Empty, False, False) Then
-                    _intListThree.Add(GetLookUp34().EditValue)
+                If GridHelper.ValidateLookUpEdit(LookUp34, String.Empty, False, False) Then
+                    _intListThree.Add(LookUp34.EditValue)
                 End If
                 If GridHelper.ValidateLookUpEdit(TargetAccountLookUp, String.Empty, False, False) Then
                     _intListThree.Add(TargetAccountLookUp.EditValue)
@@ -66,14 +66,14 @@ Partial Public Class DataEntryForm4
                 msd.PrimaryKey = {msd.Columns(CallerVerifier.GetString2(-1144101327))}
                 _intListTwo.Clear()
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143600793) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600850) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600886) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1143600874)
-                If GridHelper.ValidateLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-                    _intListTwo.Add(GetLookUp54().EditValue)
+                If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                    _intListTwo.Add(LookUp54.EditValue)
                 End If
-                If GridHelper.ValidateLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-                    _intListTwo.Add(GetLookUp8().EditValue)
+                If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                    _intListTwo.Add(LookUp8.EditValue)
                 End If
-                If GridHelper.ValidateLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-                    _intListTwo.Add(GetLookUp48().EditValue)
+                If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                    _intListTwo.Add(LookUp48.EditValue)
                 End If
                 If GridHelper.ValidateSearchLookUpEdit(ItemSearch, String.Empty, False, False) Then
                     _intListTwo.Add(ItemSearch.EditValue)
@@ -86,8 +86,8 @@ Partial Public Class DataEntryForm4
                 rowkrd = Nothing
                 Dim row As DataRow = Nothing
                 mmid = 0
-                GetButton14().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144496899))
-                GetButton14().Visible = False
+                Button14.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144496899))
+                Button14.Visible = False
                 _insertedIds.Clear()
                 DocumentName = String.Empty
                 Dim baglanti As SqlConnection
@@ -104,10 +104,10 @@ Partial Public Class DataEntryForm4
                             _firstRecordId = ExistingRecordLookUp.EditValue
                             _insertedIds.Add(_firstRecordId)
                         Else
-                            sorgu = CallerVerifier.GetString2(-1143600461) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1143600461) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             id = sqlKomut.ExecuteScalar
-                            If id = 0 Then id = GetCombo57().EditValue
+                            If id = 0 Then id = Combo57.EditValue
                             sorgu = CallerVerifier.GetString2(-1143600575) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             KasaKartID = sqlKomut.ExecuteScalar
@@ -117,18 +117,18 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144355303) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             bolidakilerivar = sqlKomut.ExecuteScalar
-                            sorgu = CallerVerifier.GetString2(-1144354850) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144354850) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             bagkod2 = sqlKomut.ExecuteScalar
-                            If GridHelper.ValidateLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-                                rowper = FindRowByCode(mdp, GetLookUp54().EditValue)
+                            If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                                rowper = FindRowByCode(mdp, LookUp54.EditValue)
                                 If rowper Is Nothing Then
                                     sqltransaction.Rollback()
                                     Exit Sub
                                 End If
                             End If
-                            If GridHelper.ValidateLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-                                rowkrd = FindRowByCode(mdp, GetLookUp48().EditValue)
+                            If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                                rowkrd = FindRowByCode(mdp, LookUp48.EditValue)
                                 If rowkrd Is Nothing Then
                                     sqltransaction.Rollback()
                                     Exit Sub
@@ -141,7 +141,7 @@ Partial Public Class DataEntryForm4
                                     Exit Sub
                                 End If
                             End If
-                            kaynakId = GetLookUp34().EditValue
+                            kaynakId = LookUp34.EditValue
                             sourcekasamasraft = FindRowByNumber(msd, kaynakId)
                             If sourcekasamasraft Is Nothing Then
                                 sqltransaction.Rollback()
@@ -174,8 +174,8 @@ Partial Public Class DataEntryForm4
                                 KasaOdTuru = CallerVerifier.GetString2(-1144224437)
                             End If
 
-                            If GridHelper.ValidateLookUpEdit(GetCombo31(), String.Empty, False, False) Then
-                                kodcumle = GetCombo31().EditValue
+                            If GridHelper.ValidateLookUpEdit(Combo31, String.Empty, False, False) Then
+                                kodcumle = Combo31.EditValue
                             Else
                                 kodcumle = CallerVerifier.GetString2(-1144224437)
                             End If
@@ -200,9 +200,9 @@ Partial Public Class DataEntryForm4
                             End If
 
                             If ModeLookUp.EditValue < 3 Then
-                                sorgu = CallerVerifier.GetString2(-1143600616) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.SwapDayMonthFormat(EndDate.Text) & CallerVerifier.GetString2(-1144016215) & IIf(ModeLookUp.EditValue < 3, CallerVerifier.GetString2(-1144101247) & AppHelper.SwapDayMonthFormat(DescriptionText.Text) & CallerVerifier.GetString2(-1144101247), CallerVerifier.GetString2(-1144224437)) & CallerVerifier.GetString2(-1144185606) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(GetTextBox52().EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(GetMemo51().Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetMemo51().Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                                sorgu = CallerVerifier.GetString2(-1143600616) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.SwapDayMonthFormat(EndDate.Text) & CallerVerifier.GetString2(-1144016215) & IIf(ModeLookUp.EditValue < 3, CallerVerifier.GetString2(-1144101247) & AppHelper.SwapDayMonthFormat(DescriptionText.Text) & CallerVerifier.GetString2(-1144101247), CallerVerifier.GetString2(-1144224437)) & CallerVerifier.GetString2(-1144185606) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(TextBox52.EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(Memo51.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Memo51.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
                             Else
-                                sorgu = CallerVerifier.GetString2(-1143600363) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(GetTextBox52().EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(GetMemo51().Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetMemo51().Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                                sorgu = CallerVerifier.GetString2(-1143600363) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(TextBox52.EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(Memo51.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Memo51.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
                             End If
 
                             sqlKomut.CommandText = sorgu
@@ -213,15 +213,15 @@ Partial Public Class DataEntryForm4
                             If _firstRecordId > 0 Then
                                 _insertedIds.Add(_firstRecordId)
 
-                                If GridHelper.ValidateLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, GetTextBox46().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin59().EditValue)), GetTextBox30().EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel22().Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, TextBox46.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin59().EditValue)), TextBox30.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label22.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
                                         sqlKomut.ExecuteNonQuery()
                                     End If
                                 End If
-                                If GridHelper.ValidateLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowkrd, GetTextBox41().Text, GetTextBox44().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(SecondarySpinEdit.EditValue)), GetTextBox24().EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel20().Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowkrd, TextBox41.Text, TextBox44.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(SecondarySpinEdit.EditValue)), TextBox24.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label20.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
                                         sqlKomut.ExecuteNonQuery()
@@ -327,10 +327,10 @@ Partial Public Class DataEntryForm4
                         End If
 
                         If SecondAccountCheck.Checked Then
-                            sorgu = CallerVerifier.GetString2(-1144355073) & GetCombo11().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144355073) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             id = sqlKomut.ExecuteScalar
-                            If id = 0 Then id = GetCombo57().EditValue
+                            If id = 0 Then id = Combo57.EditValue
                             sorgu = CallerVerifier.GetString2(-1144355187) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             KasaKartID = sqlKomut.ExecuteScalar
@@ -340,11 +340,11 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144355303) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             bolidakilerivar = sqlKomut.ExecuteScalar
-                            sorgu = CallerVerifier.GetString2(-1144354850) & GetCombo11().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144354850) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             bagkod2 = sqlKomut.ExecuteScalar
-                            If GridHelper.ValidateLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-                                rowkrd = FindRowByCode(mdp, GetLookUp8().EditValue)
+                            If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                                rowkrd = FindRowByCode(mdp, LookUp8.EditValue)
                                 If rowkrd Is Nothing Then
                                     sqltransaction.Rollback()
                                     Exit Sub
@@ -406,15 +406,15 @@ Partial Public Class DataEntryForm4
                                 End If
                             End If
 
-                            sorgu = CallerVerifier.GetString2(-1143599129) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _secondAccountId.ToString & CallerVerifier.GetString2(-1144120393) & GetCombo11().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(SecondAmountText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(GetMemo7().Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetMemo7().Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                            sorgu = CallerVerifier.GetString2(-1143599129) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _secondAccountId.ToString & CallerVerifier.GetString2(-1144120393) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144252568) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(SecondAmountText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(Memo7.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Memo7.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
                             sqlKomut.CommandText = sorgu
                             sqlKomut.ExecuteNonQuery()
                             sqlKomut.CommandText = CallerVerifier.GetString2(-1144354481)
                             _intValue04 = sqlKomut.ExecuteScalar
                             If _intValue04 > 0 Then
                                 _insertedIds.Add(_intValue04)
-                                If GridHelper.ValidateLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_intValue04, rowkrd, GetTextBox3().Text, GetTextBox5().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin13().EditValue)), SecondPriceText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetButton37().Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_intValue04, rowkrd, TextBox3.Text, TextBox5.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Spin13.EditValue)), SecondPriceText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Button37.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
                                         sqlKomut.ExecuteNonQuery()
@@ -538,7 +538,7 @@ Partial Public Class DataEntryForm4
                                 sqlKomut.ExecuteNonQuery()
                                 If ModeLookUp.EditValue = 3 Then
 
-                                    If GetTextBox52().EditValue = RemarksText.EditValue And RemarksText.EditValue = ProjectLookUp.EditValue Then
+                                    If TextBox52.EditValue = RemarksText.EditValue And RemarksText.EditValue = ProjectLookUp.EditValue Then
 
                                         sorgu = CallerVerifier.GetString2(-1143598648) & _projectEntryId.ToString & CallerVerifier.GetString2(-1144066343) & _intValue04.ToString & CallerVerifier.GetString2(-1144100262)
                                         sqlKomut.CommandText = sorgu
@@ -563,9 +563,9 @@ Partial Public Class DataEntryForm4
                             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144349796)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                                 sqltransaction.Commit()
                                 DocumentName = GridHelper.JoinIntegerList(_insertedIds, CallerVerifier.GetString2(-1144066343), True)
-                                GetButton14().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144496899)) & CallerVerifier.GetString2(-1144118488) & _insertedIds.Count.ToString
+                                Button14.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144496899)) & CallerVerifier.GetString2(-1144118488) & _insertedIds.Count.ToString
 
-                                GetButton14().Visible = True
+                                Button14.Visible = True
                                 GridHelper.ShowWarningNotice(String.Empty)
 
                                 If ServiceRegistry.GetSlot108() IsNot Nothing Then
@@ -602,10 +602,10 @@ Partial Public Class DataEntryForm4
                             _firstRecordId = ExistingRecordLookUp.EditValue
                             _insertedIds.Add(_firstRecordId)
                         Else
-                            sorgu = CallerVerifier.GetString2(-1144349925) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144349925) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             id = sqlKomut2.ExecuteScalar
-                            If id = 0 Then id = GetCombo57().EditValue
+                            If id = 0 Then id = Combo57.EditValue
                             sorgu = CallerVerifier.GetString2(-1144349518) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             KasaKartID = sqlKomut2.ExecuteScalar
@@ -615,19 +615,19 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144355303) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             bolidakilerivar = sqlKomut2.ExecuteScalar
-                            sorgu = CallerVerifier.GetString2(-1144349628) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144349628) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             bagkod2 = sqlKomut2.ExecuteScalar
 
-                            If GridHelper.ValidateLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-                                rowper = FindRowByCode(mdp, GetLookUp54().EditValue)
+                            If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                                rowper = FindRowByCode(mdp, LookUp54.EditValue)
                                 If rowper Is Nothing Then
                                     sqltransaction2.Rollback()
                                     Exit Sub
                                 End If
                             End If
-                            If GridHelper.ValidateLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-                                rowkrd = FindRowByCode(mdp, GetLookUp48().EditValue)
+                            If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                                rowkrd = FindRowByCode(mdp, LookUp48.EditValue)
                                 If rowkrd Is Nothing Then
                                     sqltransaction2.Rollback()
                                     Exit Sub
@@ -640,7 +640,7 @@ Partial Public Class DataEntryForm4
                                     Exit Sub
                                 End If
                             End If
-                            kaynakId = GetLookUp34().EditValue
+                            kaynakId = LookUp34.EditValue
                             sourcekasamasraft = FindRowByNumber(msd, kaynakId)
                             If sourcekasamasraft Is Nothing Then
                                 sqltransaction2.Rollback()
@@ -672,8 +672,8 @@ Partial Public Class DataEntryForm4
                                 KasaOdTuru = CallerVerifier.GetString2(-1144224437)
                             End If
 
-                            If GridHelper.ValidateLookUpEdit(GetCombo31(), String.Empty, False, False) Then
-                                kodcumle = GetCombo31().EditValue
+                            If GridHelper.ValidateLookUpEdit(Combo31, String.Empty, False, False) Then
+                                kodcumle = Combo31.EditValue
                             Else
                                 kodcumle = CallerVerifier.GetString2(-1144224437)
                             End If
@@ -698,9 +698,9 @@ Partial Public Class DataEntryForm4
                             End If
 
                             If ModeLookUp.EditValue < 3 Then
-                                sorgu = CallerVerifier.GetString2(-1143598716) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1143598448) & AppHelper.SwapDayMonthFormat(EndDate.Text) & CallerVerifier.GetString2(-1144506512) & IIf(ModeLookUp.EditValue < 3, CallerVerifier.GetString2(-1144074046) & AppHelper.SwapDayMonthFormat(DescriptionText.Text) & CallerVerifier.GetString2(-1144074046), CallerVerifier.GetString2(-1144224437)) & CallerVerifier.GetString2(-1144185606) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(GetTextBox52().EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(GetMemo51().Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetMemo51().Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                                sorgu = CallerVerifier.GetString2(-1143598716) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1143598448) & AppHelper.SwapDayMonthFormat(EndDate.Text) & CallerVerifier.GetString2(-1144506512) & IIf(ModeLookUp.EditValue < 3, CallerVerifier.GetString2(-1144074046) & AppHelper.SwapDayMonthFormat(DescriptionText.Text) & CallerVerifier.GetString2(-1144074046), CallerVerifier.GetString2(-1144224437)) & CallerVerifier.GetString2(-1144185606) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(TextBox52.EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(Memo51.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Memo51.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
                             Else
-                                sorgu = CallerVerifier.GetString2(-1143598482) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & GetCombo57().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1143598448) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144349246) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(GetTextBox52().EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(GetMemo51().Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetMemo51().Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                                sorgu = CallerVerifier.GetString2(-1143598482) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _firstAccountId.ToString & CallerVerifier.GetString2(-1144120393) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1143598448) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144349246) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(TextBox52.EditValue + AmountText.EditValue + CodeText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(Memo51.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Memo51.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
                             End If
 
                             sqlKomut2.CommandText = sorgu
@@ -710,15 +710,15 @@ Partial Public Class DataEntryForm4
                             If _firstRecordId > 0 Then
                                 _insertedIds.Add(_firstRecordId)
 
-                                If GridHelper.ValidateLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, GetTextBox46().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin59().EditValue)), GetTextBox30().EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel22().Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, TextBox46.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin59().EditValue)), TextBox30.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label22.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu
                                         sqlKomut2.ExecuteNonQuery()
                                     End If
                                 End If
-                                If GridHelper.ValidateLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowkrd, GetTextBox41().Text, GetTextBox44().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(SecondarySpinEdit.EditValue)), GetTextBox24().EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel20().Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowkrd, TextBox41.Text, TextBox44.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(SecondarySpinEdit.EditValue)), TextBox24.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label20.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu
                                         sqlKomut2.ExecuteNonQuery()
@@ -821,10 +821,10 @@ Partial Public Class DataEntryForm4
                         End If
 
                         If SecondAccountCheck.Checked Then
-                            sorgu = CallerVerifier.GetString2(-1144349925) & GetCombo11().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144349925) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             id = sqlKomut2.ExecuteScalar
-                            If id = 0 Then id = GetCombo11().EditValue
+                            If id = 0 Then id = Combo11.EditValue
                             sorgu = CallerVerifier.GetString2(-1144349518) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             KasaKartID = sqlKomut2.ExecuteScalar
@@ -834,11 +834,11 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144355303) & id.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             bolidakilerivar = sqlKomut2.ExecuteScalar
-                            sorgu = CallerVerifier.GetString2(-1144349628) & GetCombo11().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            sorgu = CallerVerifier.GetString2(-1144349628) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             bagkod2 = sqlKomut2.ExecuteScalar
-                            If GridHelper.ValidateLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-                                rowper = FindRowByCode(mdp, GetLookUp8().EditValue)
+                            If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                                rowper = FindRowByCode(mdp, LookUp8.EditValue)
                                 If rowper Is Nothing Then
                                     sqltransaction2.Rollback()
                                     Exit Sub
@@ -900,15 +900,15 @@ Partial Public Class DataEntryForm4
                                 End If
                             End If
 
-                            sorgu = CallerVerifier.GetString2(-1143598279) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _secondAccountId.ToString & CallerVerifier.GetString2(-1144120393) & GetCombo11().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1143598448) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144349246) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(SecondAmountText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(GetMemo7().Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetMemo7().Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144349224)
+                            sorgu = CallerVerifier.GetString2(-1143598279) & kaynakId.ToString & CallerVerifier.GetString2(-1144066343) & _secondAccountId.ToString & CallerVerifier.GetString2(-1144120393) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(KasaKartID) & CallerVerifier.GetString2(-1144016215) & IIf(mmid = 0, CallerVerifier.GetString2(-1144224437), mmid.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1143598448) & AppHelper.SwapDayMonthFormat(StartDate.Text) & CallerVerifier.GetString2(-1144349246) & StartTime.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(kasosorgu1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(kasosorgu2) & CallerVerifier.GetString2(-1144016215) & IIf(bagkod2 = 0, CallerVerifier.GetString2(-1144224437), bagkod2.ToString) & CallerVerifier.GetString2(-1144066343) & IIf(istemp = String.Empty, CallerVerifier.GetString2(-1144224437), istemp) & CallerVerifier.GetString2(-1144066343) & paraBirimKodu & CallerVerifier.GetString2(-1144066343) & paraBirimluKasaId & CallerVerifier.GetString2(-1144066343) & SecondaryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & KasaOdTuru & CallerVerifier.GetString2(-1144066343) & kodcumle & CallerVerifier.GetString2(-1144066343) & IIf(kodcumle = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(SecondAmountText.EditValue)) & CallerVerifier.GetString2(-1144066343) & IIf(Memo7.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Memo7.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144349224)
                             sqlKomut2.CommandText = sorgu
                             sqlKomut2.ExecuteNonQuery()
                             sqlKomut2.CommandText = CallerVerifier.GetString2(-1144349263)
                             _intValue04 = sqlKomut2.ExecuteScalar
                             If _intValue04 > 0 Then
                                 _insertedIds.Add(_intValue04)
-                                If GridHelper.ValidateLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_intValue04, rowper, GetTextBox3().Text, GetTextBox5().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin13().EditValue)), SecondPriceText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetButton37().Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_intValue04, rowper, TextBox3.Text, TextBox5.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Spin13.EditValue)), SecondPriceText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Button37.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu
                                         sqlKomut2.ExecuteNonQuery()
@@ -1022,7 +1022,7 @@ Partial Public Class DataEntryForm4
                                 sqlKomut2.CommandText = sorgu
                                 sqlKomut2.ExecuteNonQuery()
                                 If ModeLookUp.EditValue = 3 Then
-                                    If GetTextBox52().EditValue = RemarksText.EditValue And RemarksText.EditValue = ProjectLookUp.EditValue Then
+                                    If TextBox52.EditValue = RemarksText.EditValue And RemarksText.EditValue = ProjectLookUp.EditValue Then
 
                                         sorgu = CallerVerifier.GetString2(-1143598648) & _projectEntryId.ToString & CallerVerifier.GetString2(-1144066343) & _intValue04.ToString & CallerVerifier.GetString2(-1144100262)
                                         sqlKomut2.CommandText = sorgu
@@ -1046,9 +1046,9 @@ Partial Public Class DataEntryForm4
                             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144349796)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), Windows.Forms.MessageBoxButtons.YesNoCancel, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                                 sqltransaction2.Commit()
                                 DocumentName = GridHelper.JoinIntegerList(_insertedIds, CallerVerifier.GetString2(-1144066343), True)
-                                GetButton14().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144496899)) & CallerVerifier.GetString2(-1144118488) & _insertedIds.Count.ToString
+                                Button14.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144496899)) & CallerVerifier.GetString2(-1144118488) & _insertedIds.Count.ToString
 
-                                GetButton14().Visible = True
+                                Button14.Visible = True
                                 GridHelper.ShowWarningNotice(String.Empty)
                                 If ServiceRegistry.GetSlot108() IsNot Nothing Then
                                     ServiceRegistry.GetSlot108().RefreshData(Nothing, Nothing)

@@ -142,31 +142,31 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' And, not AndAlso, so both validations always run. If EditValue cannot be converted
             ' by CInt, the catch sets the same fallback text as the invalid case.
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp34(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-                GetLabel22().Text = GetDisplayValue(bisc, CInt(GetLookUp54().EditValue)).ToString()
+            If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
+                label22.Text = GetDisplayValue(bisc, CInt(LookUp54.EditValue)).ToString()
             Else
-                GetLabel22().Text = CallerVerifier.GetString2(-1144099316)
+                label22.Text = CallerVerifier.GetString2(-1144099316)
             End If
         Catch ex As Exception
-            GetLabel22().Text = CallerVerifier.GetString2(-1144099316)
+            label22.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
 
     Private Sub RefreshSecondLabel()
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp34(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-                GetLabel20().Text = GetDisplayValue(bisc, CInt(GetLookUp48().EditValue)).ToString()
+            If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
+                label20.Text = GetDisplayValue(bisc, CInt(LookUp48.EditValue)).ToString()
             Else
-                GetLabel20().Text = CallerVerifier.GetString2(-1144099316)
+                label20.Text = CallerVerifier.GetString2(-1144099316)
             End If
         Catch ex As Exception
-            GetLabel20().Text = CallerVerifier.GetString2(-1144099316)
+            label20.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
 
     Private Sub RefreshThirdLabel()
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp34(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(ItemSearch(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(ItemSearch(), String.Empty, False, False) Then
                 GetItemInfoLabel().Text = GetDisplayValue(bisc, CInt(ItemSearch().EditValue)).ToString()
             Else
                 GetItemInfoLabel().Text = CallerVerifier.GetString2(-1144099316)
@@ -178,13 +178,13 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub RefreshFourthLabel()
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetSecondTypeLookUp(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-                GetButton37().Text = GetDisplayValue(bisl, CInt(GetLookUp8().EditValue)).ToString()
+            If GridHelper.ValidateSearchLookUpEdit(GetSecondTypeLookUp(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
+                Button37.Text = GetDisplayValue(bisl, CInt(LookUp8.EditValue)).ToString()
             Else
-                GetButton37().Text = CallerVerifier.GetString2(-1144099316)
+                Button37.Text = CallerVerifier.GetString2(-1144099316)
             End If
         Catch ex As Exception
-            GetButton37().Text = CallerVerifier.GetString2(-1144099316)
+            Button37.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
 
@@ -245,14 +245,14 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' Column 0 is hidden by position, not by name. If the view has no columns yet, the
             ' exception is swallowed and nothing is hidden.
-            CType(GetLookUp54().Properties.View, DevExpress.XtraGrid.Views.Base.ColumnView).Columns(0).Visible = False
+            CType(LookUp54.Properties.View, DevExpress.XtraGrid.Views.Base.ColumnView).Columns(0).Visible = False
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub HideSecondLookupColumn(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            CType(GetLookUp48().Properties.View, DevExpress.XtraGrid.Views.Base.ColumnView).Columns(0).Visible = False
+            CType(LookUp48.Properties.View, DevExpress.XtraGrid.Views.Base.ColumnView).Columns(0).Visible = False
         Catch ex As Exception
         End Try
     End Sub
@@ -265,7 +265,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub LoadRecordDetails(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
                 bisw = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295984) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) &
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class DataEntryForm4
                        CallerVerifier.GetString2(-1144296105) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296141), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144296174) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295693), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295714) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) &
-                       CallerVerifier.GetString2(-1144295745) & CallerVerifier.GetString2(-1144295808) & CInt(GetLookUp54().EditValue).ToString() & CallerVerifier.GetString2(-1144100262)
+                       CallerVerifier.GetString2(-1144295745) & CallerVerifier.GetString2(-1144295808) & CInt(LookUp54.EditValue).ToString() & CallerVerifier.GetString2(-1144100262)
 
                 Dim drSql As SqlClient.SqlDataReader
                 Dim drOle As OleDb.OleDbDataReader
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' Text is later edited.
                         GetGroupText().Text = drSql.Item(CallerVerifier.GetString2(-1144295887))
                         GetGroupText().Tag = drSql.Item(CallerVerifier.GetString2(-1144295887))
-                        GetTextBox30().EditValue = drSql.Item(CallerVerifier.GetString2(-1143027133))
+                        TextBox30.EditValue = drSql.Item(CallerVerifier.GetString2(-1143027133))
                     End If
                     drSql.Close()
                     drSql = Nothing
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         drOle.Read()
                         GetGroupText().Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
                         GetGroupText().Tag = drOle.Item(CallerVerifier.GetString2(-1144295887))
-                        GetTextBox30().EditValue = drOle.Item(CallerVerifier.GetString2(-1143027133))
+                        TextBox30.EditValue = drOle.Item(CallerVerifier.GetString2(-1143027133))
                     End If
                     drOle.Close()
                     drOle = Nothing
@@ -306,17 +306,17 @@ Partial Public NotInheritable Class DataEntryForm4
 
                 ' A result above 0 selects that value in GetLookUp8. Zero or less clears it to
                 ' DBNull.
-                Dim relatedId As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143597774) & CInt(GetLookUp54().EditValue).ToString() & CallerVerifier.GetString2(-1144100262))
+                Dim relatedId As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143597774) & CInt(LookUp54.EditValue).ToString() & CallerVerifier.GetString2(-1144100262))
                 If relatedId > 0 Then
-                    GetLookUp8().EditValue = relatedId
+                    LookUp8.EditValue = relatedId
                 Else
-                    GetLookUp8().EditValue = DBNull.Value
+                    LookUp8.EditValue = DBNull.Value
                 End If
             Else
                 ' An invalid selection clears the text and sets the number to 0.0. Tag is left as
                 ' it was.
                 GetGroupText().Text = String.Empty
-                GetTextBox30().EditValue = 0.0
+                TextBox30.EditValue = 0.0
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144295936) & ex.Message.ToString(), 10000)
@@ -334,7 +334,7 @@ Partial Public NotInheritable Class DataEntryForm4
     ''' </summary>
     Private Sub LoadSecondRecord(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
                 bisw = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295984) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) &
@@ -343,15 +343,15 @@ Partial Public NotInheritable Class DataEntryForm4
                        CallerVerifier.GetString2(-1144296105) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296141), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144296174) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295693), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295714) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) &
-                       CallerVerifier.GetString2(-1144295745) & CallerVerifier.GetString2(-1144295808) & CInt(GetLookUp48().EditValue).ToString() & CallerVerifier.GetString2(-1144100262)
+                       CallerVerifier.GetString2(-1144295745) & CallerVerifier.GetString2(-1144295808) & CInt(LookUp48.EditValue).ToString() & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsLocalMode Then
                     Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, bisw, True)
                     If drSql.HasRows Then
                         drSql.Read()
-                        GetTextBox41().Text = drSql.Item(CallerVerifier.GetString2(-1144295887))
-                        GetTextBox41().Tag = drSql.Item(CallerVerifier.GetString2(-1144295887))
-                        GetTextBox24().EditValue = drSql.Item(CallerVerifier.GetString2(-1143027133))
+                        TextBox41.Text = drSql.Item(CallerVerifier.GetString2(-1144295887))
+                        TextBox41.Tag = drSql.Item(CallerVerifier.GetString2(-1144295887))
+                        TextBox24.EditValue = drSql.Item(CallerVerifier.GetString2(-1143027133))
                     End If
                     drSql.Close()
                     drSql = Nothing
@@ -359,16 +359,16 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim drOle As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, bisw, True)
                     If drOle.HasRows Then
                         drOle.Read()
-                        GetTextBox41().Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
-                        GetTextBox41().Tag = drOle.Item(CallerVerifier.GetString2(-1144295887))
-                        GetTextBox24().EditValue = drOle.Item(CallerVerifier.GetString2(-1143027133))
+                        TextBox41.Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
+                        TextBox41.Tag = drOle.Item(CallerVerifier.GetString2(-1144295887))
+                        TextBox24.EditValue = drOle.Item(CallerVerifier.GetString2(-1143027133))
                     End If
                     drOle.Close()
                     drOle = Nothing
                 End If
             Else
-                GetTextBox41().Text = String.Empty
-                GetTextBox24().EditValue = 0.0
+                TextBox41.Text = String.Empty
+                TextBox24.EditValue = 0.0
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143597321) & ex.Message.ToString(), 10000)
@@ -382,13 +382,13 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' An invalid selection loads nothing, but Finally still recomputes bisf from the
             ' current bise.
-            If GridHelper.ValidateLookUpEdit(GetCombo57(), String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(Combo57, String.Empty, False, False) Then
                 bisw = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295550) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295559) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295662) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295220) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) &
-                       CallerVerifier.GetString2(-1144295245) & GetCombo57().EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
+                       CallerVerifier.GetString2(-1144295245) & Combo57.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsLocalMode Then
                     Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, bisw, True)
@@ -401,7 +401,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' The memo is only overwritten when the stored text is non-empty, so an
                         ' empty value keeps the earlier memo text.
                         If drSql.Item(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then
-                            GetMemo51().Text = drSql.Item(CallerVerifier.GetString2(-1144295346))
+                            Memo51.Text = drSql.Item(CallerVerifier.GetString2(-1144295346))
                         End If
                     Else
                         ' The reader is closed before the message box. Return still runs Finally,
@@ -418,7 +418,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         drOle.Read()
                         bise = CByte(drOle.Item(CallerVerifier.GetString2(-1144295311)))
                         If drOle.Item(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then
-                            GetMemo51().Text = drOle.Item(CallerVerifier.GetString2(-1144295346))
+                            Memo51.Text = drOle.Item(CallerVerifier.GetString2(-1144295346))
                         End If
                     Else
                         drOle.Close()
@@ -438,19 +438,19 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub ShowFirstDetails(ByVal sender As Object, ByVal e As EventArgs)
         ' The window opens only for a valid selection. Otherwise the click does nothing.
-        If GridHelper.ValidateSearchLookUpEdit(GetLookUp54(), String.Empty, False, False) Then
-            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetLookUp54().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
+            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(LookUp54.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
         End If
     End Sub
 
     Private Sub ShowSecondDetails(ByVal sender As Object, ByVal e As EventArgs)
-        If GridHelper.ValidateSearchLookUpEdit(GetLookUp48(), String.Empty, False, False) Then
-            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetLookUp48().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
+            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(LookUp48.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
         End If
     End Sub
 
     Private Sub ShowFormDetails(ByVal sender As Object, ByVal e As EventArgs)
-        FormLauncher.OpenSelectedItemForm(GetCombo57())
+        FormLauncher.OpenSelectedItemForm(Combo57)
     End Sub
 
 #End Region

@@ -47,7 +47,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' This hides the first column of the search view. Errors are ignored, for example when
             ' the view has no columns yet.
-            GetLookUp34().Properties.View.Columns(0).Visible = False
+            LookUp34.Properties.View.Columns(0).Visible = False
         Catch ex As Exception
         End Try
     End Sub
@@ -63,10 +63,10 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' With a valid selection, the search grid opens on that id. Without one, an editor
             ' opens for a new entry instead.
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp34(), String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, CInt(GetLookUp34().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetLookUp34(), CallerVerifier.GetString2(-1144101327), Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, CInt(LookUp34.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, LookUp34, CallerVerifier.GetString2(-1144101327), Nothing)
             Else
-                Dim editForm As New ConfigurationEditForm(True, 0, False, GetLookUp34(), False, True)
+                Dim editForm As New ConfigurationEditForm(True, 0, False, LookUp34, False, True)
                 ' The editor is made an owned form, so Windows Forms keeps it above this form and
                 ' closes it together with this form.
                 Me.AddOwnedForm(editForm)
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub HideThirdLookupColumn(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            GetLookUp8().Properties.View.Columns(0).Visible = False
+            LookUp8.Properties.View.Columns(0).Visible = False
         Catch ex As Exception
         End Try
     End Sub
@@ -99,8 +99,8 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub OpenThirdDetail(ByVal sender As Object, ByVal e As EventArgs)
         ' Nothing opens without a valid selection, and there is no Try, so errors from the
         ' launcher reach the caller.
-        If GridHelper.ValidateSearchLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
-            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetLookUp8().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
+            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(LookUp8.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
         End If
     End Sub
 
@@ -115,9 +115,9 @@ Partial Public NotInheritable Class DataEntryForm4
 
         Try
 
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp34(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) Then
 
-                If GetLookUp34().EditValue.ToString.Length > 0 Then
+                If LookUp34.EditValue.ToString.Length > 0 Then
 
                     ' The id is passed through CInt before it goes into the query text, so a
                     ' non-numeric EditValue throws here and is reported by the outer catch.
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         CallerVerifier.GetString2(-1144294008) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294000), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1144294025) &
-                        CInt(GetLookUp34().EditValue).ToString & CallerVerifier.GetString2(-1144100262)
+                        CInt(LookUp34.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
                     ' IsDirty picks the SqlClient path or the OleDb path. Both branches read the
                     ' same columns in the same way, so a change to one branch has to be made in
@@ -180,9 +180,9 @@ Partial Public NotInheritable Class DataEntryForm4
 
                                 ' A PerSona of 0 is shown as an empty combo, not as the value 0.
                                 If dr("PerSona") = 0 Then
-                                    GetCombo31().EditValue = DBNull.Value
+                                    Combo31.EditValue = DBNull.Value
                                 Else
-                                    GetCombo31().EditValue = dr("PerSona")
+                                    Combo31.EditValue = dr("PerSona")
                                 End If
 
                             Catch ex As Exception
@@ -215,9 +215,9 @@ Partial Public NotInheritable Class DataEntryForm4
                                 FileNameText().EditValue = dr("OffPrice")
 
                                 If dr("PerSona") = 0 Then
-                                    GetCombo31().EditValue = DBNull.Value
+                                    Combo31.EditValue = DBNull.Value
                                 Else
-                                    GetCombo31().EditValue = dr("PerSona")
+                                    Combo31.EditValue = dr("PerSona")
                                 End If
                             Catch ex As Exception
                                 GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     ' newly loaded first brand. The second lookup only copies the first one when a
                     ' row was found, because the no-row paths exit before this point.
                     UpdatePrimaryDirection()
-                    GetSecondLookUp().EditValue = GetLookUp34().EditValue
+                    GetSecondLookUp().EditValue = LookUp34.EditValue
 
                 End If
 
@@ -305,7 +305,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
         Try
 
-            If GridHelper.ValidateLookUpEdit(GetCombo11(), String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(Combo11, String.Empty, False, False) Then
 
                 queryText =
                         CallerVerifier.GetString2(-1144295917) &
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         CallerVerifier.GetString2(-1144293151) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1144295245) &
-                        CInt(GetCombo11().EditValue).ToString & CallerVerifier.GetString2(-1144100262)
+                        CInt(Combo11.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsDirty Then
                     Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' The memo is overwritten only when PerSona2 has text. An empty value
                         ' keeps whatever text was already there.
                         If dr.Item("PerSona2").ToString.Length > 0 Then
-                            GetMemo7().Text = dr.Item("PerSona2")
+                            Memo7.Text = dr.Item("PerSona2")
                         End If
 
                     Else
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
 
                         If dr.Item("PerSona2").ToString.Length > 0 Then
-                            GetMemo7().Text = dr.Item("PerSona2")
+                            Memo7.Text = dr.Item("PerSona2")
                         End If
 
                     Else
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub LoadHeader(ByVal sender As Object, ByVal e As EventArgs)
 
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetLookUp8(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
 
                 queryText =
                 CallerVerifier.GetString2(-1144044582) &
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) &
                 CallerVerifier.GetString2(-1144295745) &
                 CallerVerifier.GetString2(-1144295808) &
-                CInt(GetLookUp8().EditValue).ToString & CallerVerifier.GetString2(-1144100262)
+                CInt(LookUp8.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
 
                 If DataAccess.IsDirty Then
@@ -414,8 +414,8 @@ Partial Public NotInheritable Class DataEntryForm4
                         dr.Read()
                         ' Tag keeps the name as it was read from the database, separate from any
                         ' later edit to Text.
-                        GetTextBox3().Text = dr("Name")
-                        GetTextBox3().Tag = dr("Name")
+                        TextBox3.Text = dr("Name")
+                        TextBox3.Tag = dr("Name")
                         GetGroupLookUp().EditValue = dr("GroupPartId")
                     End If
 
@@ -428,8 +428,8 @@ Partial Public NotInheritable Class DataEntryForm4
 
                     If dr.HasRows Then
                         dr.Read()
-                        GetTextBox3().Text = dr("Name")
-                        GetTextBox3().Tag = dr("Name")
+                        TextBox3.Text = dr("Name")
+                        TextBox3.Tag = dr("Name")
                         GetGroupLookUp().EditValue = dr("GroupPartId")
                     End If
 
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 End If
 
             Else
-                GetTextBox3().Text = String.Empty
+                TextBox3.Text = String.Empty
                 ' The group is cleared with 0D, not DBNull, so the group lookup gets a numeric
                 ' empty value.
                 GetGroupLookUp().EditValue = 0D
@@ -605,8 +605,8 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub OnQuantityChanged(ByVal sender As Object, ByVal e As EventArgs)
         ' The line amount is calculated before the quantity is copied to GetSpin13. For example, 3
         ' × 12.5 puts 37.5 into GetTextBox52.
-        MultiplyValues(GetSpin59(), GetTextBox30(), GetTextBox52())
-        GetSpin13().EditValue = GetSpin59().EditValue
+        MultiplyValues(GetSpin59(), TextBox30, TextBox52)
+        Spin13.EditValue = GetSpin59().EditValue
     End Sub
 
     Private Sub MultiplyValues(ByVal factor1 As DevExpress.XtraEditors.TextEdit, ByVal factor2 As DevExpress.XtraEditors.TextEdit, ByVal result As DevExpress.XtraEditors.TextEdit)

@@ -74,16 +74,16 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' Type 1 does not recalculate the selection here. It gets its only recalculation
                 ' at the end, after the rate lines are in.
                 If GetMovementTypeEdit().EditValue = 1 Then
-                    GetCombo57().EditValue = FormLauncher.ColumnCount
+                    Combo57.EditValue = FormLauncher.ColumnCount
                     Me.isFirstMode = True
                 ElseIf GetMovementTypeEdit().EditValue = 2 Then
-                    GetCombo57().EditValue = FormLauncher.LineCount
+                    Combo57.EditValue = FormLauncher.LineCount
                     Me.RecalculateSelection(GetDocumentEdit().EditValue)
                 Else
                     Me.RecalculateSelection(GetDocumentEdit().EditValue)
-                    GridHelper.LoadLookUpValue(GetCombo57(), CallerVerifier.GetString2(-1143590788))
+                    GridHelper.LoadLookUpValue(Combo57, CallerVerifier.GetString2(-1143590788))
                     Me.LoadPrimaryDirectionFromDb(Nothing, Nothing)
-                    GridHelper.LoadLookUpValue(GetCombo11(), CallerVerifier.GetString2(-1143590871))
+                    GridHelper.LoadLookUpValue(Combo11, CallerVerifier.GetString2(-1143590871))
                     Me.LoadDescription(Nothing, Nothing)
                 End If
 
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' Only the first row is used. With no rows the header controls keep
                         ' whatever they held before.
                         reader.Read()
-                        GetLookUp34().EditValue = reader(CallerVerifier.GetString2(-1144216835))
+                        LookUp34.EditValue = reader(CallerVerifier.GetString2(-1144216835))
                         ' These three fields are assigned without a null check, so a NULL date
                         ' throws and ends the whole load through the catch.
                         GetDeliveryDateEdit().DateTime = reader(CallerVerifier.GetString2(-1144104745))
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, Me.sqlText, True)
                     If oleReader.HasRows = True Then
                         oleReader.Read()
-                        GetLookUp34().EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
+                        LookUp34.EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
                         GetDeliveryDateEdit().DateTime = oleReader(CallerVerifier.GetString2(-1144104745))
                         GetInvoiceDateEdit().DateTime = oleReader(CallerVerifier.GetString2(-1144179718))
                         If AppHelper.IsNullOrEmptyValue(oleReader(CallerVerifier.GetString2(-1144226630))) = False Then
@@ -150,11 +150,11 @@ Partial Public NotInheritable Class DataEntryForm4
                 Dim rowIndex As Byte = 0
                 ' The second line is reset to its defaults before reading. If the document has
                 ' only one rate row, no second line is left over from the previous document.
-                GetLookUp48().EditValue = DBNull.Value
+                LookUp48.EditValue = DBNull.Value
                 Me.LoadSecondRecord(Nothing, Nothing)
                 SecondarySpinEdit().EditValue = 1
-                GetTextBox24().EditValue = 0.0
-                GetTextBox44().EditValue = String.Empty
+                TextBox24.EditValue = 0.0
+                TextBox44.EditValue = String.Empty
                 Me.sqlText = CallerVerifier.GetString2(-1143597179) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143597242) & GetDocumentEdit().EditValue.ToString() & CallerVerifier.GetString2(-1143597310)
                 If DataAccess.IsDirty = True Then
                     rateReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Me.sqlText, True)
@@ -162,20 +162,20 @@ Partial Public NotInheritable Class DataEntryForm4
                         While rateReader.Read
                             rowIndex += 1
                             If rowIndex = 1 Then
-                                GetLookUp54().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp54.EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 ' The loader runs after the key is set and before the rate and
                                 ' texts are assigned, so the stored values are what remain in
                                 ' those fields.
                                 Me.LoadRecordDetails(Nothing, Nothing)
                                 GetSpin59().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox30().EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox46().EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
+                                TextBox30.EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox46.EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             ElseIf rowIndex = 2 Then
-                                GetLookUp48().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp48.EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadSecondRecord(Nothing, Nothing)
                                 SecondarySpinEdit().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox24().EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox44().EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
+                                TextBox24.EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox44.EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             Else
                                 ItemSearch().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails3(Nothing, Nothing)
@@ -193,17 +193,17 @@ Partial Public NotInheritable Class DataEntryForm4
                         While oleRateReader.Read
                             rowIndex += 1
                             If rowIndex = 1 Then
-                                GetLookUp54().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp54.EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails(Nothing, Nothing)
                                 GetSpin59().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox30().EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox46().EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
+                                TextBox30.EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox46.EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             ElseIf rowIndex = 2 Then
-                                GetLookUp48().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp48.EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadSecondRecord(Nothing, Nothing)
                                 SecondarySpinEdit().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox24().EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox44().EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
+                                TextBox24.EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox44.EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             Else
                                 ItemSearch().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails3(Nothing, Nothing)

@@ -637,12 +637,12 @@ Partial Module DataImporter
             ' ContentLength must be set before GetRequestStream is called.
             request.ContentLength = requestBytes.Length
 
-            requestStream = request.GetRequestStream()
+            requestStream = request.requestStream
             requestStream.Write(requestBytes, 0, requestBytes.Length)
             requestStream.Close()
 
             responseText = String.Empty
-            response = CType(request.GetResponse(), HttpWebResponse)
+            response = CType(request.response, HttpWebResponse)
             responseReader = New IO.StreamReader(response.GetResponseStream())
 
             Using responseReader

@@ -47,14 +47,14 @@ Partial Public NotInheritable Class DateRangeForm6
             ' dt still equal to today means no source gave an earlier date, and the colour shows
             ' which case applied.
             If dt = CDate(Now.ToString("yyyy/MM/dd")) Then
-                GetStartDate().BackColor = Color.AliceBlue
+                StartDate.BackColor = Color.AliceBlue
             Else
-                GetStartDate().BackColor = Color.Azure
+                StartDate.BackColor = Color.Azure
             End If
 
             ' Reached only when nothing above threw, so a failure leaves the editor's value as it
             ' was.
-            GetStartDate().EditValue = dt
+            StartDate.EditValue = dt
 
         Catch
         End Try
@@ -64,13 +64,13 @@ Partial Public NotInheritable Class DateRangeForm6
         Try
             ' DateTime.MinValue stands for an unset date, and only the first failing check is
             ' reported.
-            If GetStartDate().DateTime = DateTime.MinValue Then
+            If StartDate.DateTime = DateTime.MinValue Then
                 XtraMessageBox.Show(TranslationModule.Translate("شروع تاریخ اشتباه است"), TranslationModule.Translate("هشدار"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
-            ElseIf GetEndDate().DateTime = DateTime.MinValue Then
+            ElseIf EndDate.DateTime = DateTime.MinValue Then
                 XtraMessageBox.Show(TranslationModule.Translate("پایان تاریخ اشتباه است"), TranslationModule.Translate("هشدار"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
-            ElseIf GetStartDate().DateTime > GetEndDate().DateTime Then
+            ElseIf StartDate.DateTime > EndDate.DateTime Then
                 XtraMessageBox.Show(TranslationModule.Translate("پایان تاریخ باید بزرگتر از شروع تاریخ باشد"), TranslationModule.Translate("هشدار"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
             Else
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class DateRangeForm6
             ' IsItemCountUnchanged compares this with the list's item count, so it is True when
             ' every item is selected.
             _currentPage = CountedRows
-            GetNoteLabel().Text = String.Format("{0}: {1}", TranslationModule.Translate("ردیف انتخاب شده"), CountedRows)
+            NoteLabel.Text = String.Format("{0}: {1}", TranslationModule.Translate("ردیف انتخاب شده"), CountedRows)
 
             GetContractList().RefreshEditValue()
         Catch
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class DateRangeForm6
     End Function
 
     Private Function IsSecondItemCountUnchanged() As Boolean
-        If GetStatusList().Properties.Items.Count = _pageCount Then
+        If StatusList.Properties.Items.Count = _pageCount Then
             Return True
         Else
             Return False

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class DateRangeForm6
 
             GroupOneRemarkTable = Nothing
 
-            If GetShowAllCheck().Checked Then
+            If ShowAllCheck.Checked Then
 
                 If GetItemList().EditValue.ToString.Length > 0 Then
 
@@ -37,10 +37,10 @@ Partial Public NotInheritable Class DateRangeForm6
                         CallerVerifier.GetString2(-1143715341) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143033697), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143715445) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143033071), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143715518) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143032625), CallerVerifier.GetString2(-1144099316)) &
-                        CallerVerifier.GetString2(-1143715560) & AppHelper.FormatQuotedDate(GetEndDate().Text) &
-                        CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(GetStartDate().Text) &
+                        CallerVerifier.GetString2(-1143715560) & AppHelper.FormatQuotedDate(EndDate.Text) &
+                        CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
-                        IIf(GetProductList().EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & GetProductList().EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
+                        IIf(ProductList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & ProductList.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & GetItemList().EditValue & CallerVerifier.GetString2(-1144051193))
 
                     GroupOneMainTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1144031639))
@@ -77,10 +77,10 @@ Partial Public NotInheritable Class DateRangeForm6
                         CallerVerifier.GetString2(-1143714418) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143714446) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143714515) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144051798), CallerVerifier.GetString2(-1144099316)) &
-                        CallerVerifier.GetString2(-1143714553) & AppHelper.FormatQuotedDate(GetEndDate().Text) &
-                        CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(GetStartDate().Text) &
+                        CallerVerifier.GetString2(-1143714553) & AppHelper.FormatQuotedDate(EndDate.Text) &
+                        CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
-                        IIf(GetProductList().EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & GetProductList().EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
+                        IIf(ProductList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & ProductList.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         CallerVerifier.GetString2(-1143713814) &
                         IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & GetItemList().EditValue & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143713867)
@@ -123,12 +123,12 @@ Partial Public NotInheritable Class DateRangeForm6
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143713688), 10000)
                 End If
 
-                If GetProductList().EditValue.ToString.Length > 0 Then
+                If ProductList.EditValue.ToString.Length > 0 Then
                     _currentQuery = CallerVerifier.GetString2(-1143718068) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143713438), CallerVerifier.GetString2(-1144100244)) &
-                        CallerVerifier.GetString2(-1143713419) & AppHelper.FormatQuotedDate(GetEndDate().Text) &
-                        CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(GetStartDate().Text) &
+                        CallerVerifier.GetString2(-1143713419) & AppHelper.FormatQuotedDate(EndDate.Text) &
+                        CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
-                        IIf(GetProductList().EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & GetProductList().EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
+                        IIf(ProductList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & ProductList.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         CallerVerifier.GetString2(-1143713814) &
                         IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & GetItemList().EditValue & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143734119) &
@@ -150,19 +150,19 @@ Partial Public NotInheritable Class DateRangeForm6
 
             End If
 
-            If GetExportCheck().Checked Then
+            If ExportCheck.Checked Then
 
-                If GetStatusList().EditValue.ToString.Length > 0 Then
+                If StatusList.EditValue.ToString.Length > 0 Then
 
                     _currentQuery = CallerVerifier.GetString2(-1143673713) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710317), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143710348) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710451), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143709974) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710040), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143710073) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710115), CallerVerifier.GetString2(-1144099316)) &
-                        CallerVerifier.GetString2(-1143710150) & AppHelper.FormatQuotedDate(GetEndDate().Text) &
-                        CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(GetStartDate().Text) &
+                        CallerVerifier.GetString2(-1143710150) & AppHelper.FormatQuotedDate(EndDate.Text) &
+                        CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
-                        IIf(GetRegionList().EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & GetRegionList().EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) &
-                        IIf(IsSecondItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & GetStatusList().EditValue & CallerVerifier.GetString2(-1144051193))
+                        IIf(RegionList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & RegionList.EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) &
+                        IIf(IsSecondItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & StatusList.EditValue & CallerVerifier.GetString2(-1144051193))
 
                     GroupTwoMainTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1144031639))
 
@@ -191,17 +191,17 @@ Partial Public NotInheritable Class DateRangeForm6
                     Next
                 End If
 
-                If GetStatusList().EditValue.ToString.Length > 0 Then
+                If StatusList.EditValue.ToString.Length > 0 Then
                     _currentQuery = CallerVerifier.GetString2(-1143725991) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143725405) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143725422) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143725496) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143725523), CallerVerifier.GetString2(-1144099316)) &
-                        CallerVerifier.GetString2(-1143725553) & AppHelper.FormatQuotedDate(GetEndDate().Text) &
-                        CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(GetStartDate().Text) &
+                        CallerVerifier.GetString2(-1143725553) & AppHelper.FormatQuotedDate(EndDate.Text) &
+                        CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
-                        IIf(GetRegionList().EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & GetRegionList().EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) &
+                        IIf(RegionList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & RegionList.EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) &
                         CallerVerifier.GetString2(-1143725285) &
-                        IIf(IsSecondItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143724855) & GetStatusList().EditValue & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(IsSecondItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143724855) & StatusList.EditValue & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143724884)
 
                     GroupTwoExtraTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1144031639))
@@ -229,14 +229,14 @@ Partial Public NotInheritable Class DateRangeForm6
                     DataAccess.FillNullColumnsWithDefaults(drPo2, False)
                 Next
 
-                If GetRegionList().EditValue.ToString.Length > 0 Then
+                If RegionList.EditValue.ToString.Length > 0 Then
                     _currentQuery = CallerVerifier.GetString2(-1143732136) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) &
-                        CallerVerifier.GetString2(-1143724715) & AppHelper.FormatQuotedDate(GetEndDate().Text) &
-                        CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(GetStartDate().Text) &
+                        CallerVerifier.GetString2(-1143724715) & AppHelper.FormatQuotedDate(EndDate.Text) &
+                        CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
-                        IIf(GetRegionList().EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & GetRegionList().EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) &
+                        IIf(RegionList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & RegionList.EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) &
                         CallerVerifier.GetString2(-1143725285) &
-                        IIf(IsSecondItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & GetStatusList().EditValue & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(IsSecondItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & StatusList.EditValue & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143731823) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1143723604) &

@@ -8,8 +8,8 @@ Partial Public NotInheritable Class DateRangeForm6
             Dim doc As New List(Of String)
             ' A document is attached only when its file exists and holds more than zero bytes, so
             ' a missing or empty file adds nothing to the list.
-            If File.Exists(GetSearchText().Text) Then If AppHelper.GetFileSizeBytes(GetSearchText().Text) > 0 Then doc.Add(GetSearchText().Text)
-            If File.Exists(GetReportText().Text) Then If AppHelper.GetFileSizeBytes(GetReportText().Text) > 0 Then doc.Add(GetReportText().Text)
+            If File.Exists(SearchText.Text) Then If AppHelper.GetFileSizeBytes(SearchText.Text) > 0 Then doc.Add(SearchText.Text)
+            If File.Exists(ReportText.Text) Then If AppHelper.GetFileSizeBytes(ReportText.Text) > 0 Then doc.Add(ReportText.Text)
             Dim mail As SnippetEditorForm
             Dim recipientAddress, subjectText, senderName As String
             Dim attachmentPaths As String = MailHelper.JoinExistingFilePaths(doc)
@@ -22,8 +22,8 @@ Partial Public NotInheritable Class DateRangeForm6
             ' The send time keeps hours and minutes, while the period's start and end dates are
             ' written without a time.
             Me.HtmlText = Me.HtmlText.Replace(CallerVerifier.GetString2(-1143720680), Format(Now, "dd.MM.yyyy HH:mm"))
-            Me.HtmlText = Me.HtmlText.Replace(CallerVerifier.GetString2(-1143720213), Format(GetEndDate().DateTime, "dd.MM.yyyy"))
-            Me.HtmlText = Me.HtmlText.Replace(CallerVerifier.GetString2(-1143720219), Format(GetStartDate().DateTime, "dd.MM.yyyy"))
+            Me.HtmlText = Me.HtmlText.Replace(CallerVerifier.GetString2(-1143720213), Format(EndDate.DateTime, "dd.MM.yyyy"))
+            Me.HtmlText = Me.HtmlText.Replace(CallerVerifier.GetString2(-1143720219), Format(StartDate.DateTime, "dd.MM.yyyy"))
             Me.HtmlText = Me.HtmlText.Replace(CallerVerifier.GetString2(-1143720207), DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1143703843)))
             mail = New SnippetEditorForm(recipientAddress, senderName, MailHelper.DefaultSenderAddress, True, Me.HtmlText, attachmentPaths, subjectText)
             ' As an owned form, the mail window stays above this form and closes with it.
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub ShowMainWindow(aa As Object, as1 As EventArgs)
         Try
             AppHost.cour().Show(Me)
-            ServiceRegistry.GetSlot116().Txthalizalecek.Text = GetSearchText().Text
+            ServiceRegistry.GetSlot116().Txthalizalecek.Text = SearchText.Text
         Catch
         End Try
     End Sub

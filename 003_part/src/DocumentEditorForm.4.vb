@@ -114,7 +114,7 @@ Partial Public NotInheritable Class DocumentEditorForm
     Public Sub SetContent(html As String)
         Try
             GetMemoEdit().Text = html
-            GetPreviewBrowser().DocumentText = GetMemoEdit().Text
+            PreviewBrowser.DocumentText = GetMemoEdit().Text
             GetRichEditControl().Document.HtmlText = html
         Catch
 
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class DocumentEditorForm
             ' Both views are rebuilt from the editor's whole range, so the memo always shows the
             ' editor's HTML and not text typed into the memo.
             GetMemoEdit().Text = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
-            GetPreviewBrowser().DocumentText = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
+            PreviewBrowser.DocumentText = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
         Catch
 
         End Try
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class DocumentEditorForm
             If Not e.Page Is Nothing Then
                 ' Only the HTML view tab needs the preview rebuilt when it is shown.
                 If e.Page.Name = grpHtmlView.Name Then
-                    GetPreviewBrowser().DocumentText = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
+                    PreviewBrowser.DocumentText = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
                 End If
             End If
         Catch

@@ -140,8 +140,8 @@ Partial Public NotInheritable Class EntryEditForm7
 
                     Dim DebitAccount As String
 
-                    If GridHelper.ValidateLookUpEdit(GetLookUpEdit3(), String.Empty, False, False) Then
-                        DebitAccount = CStr(GetLookUpEdit3().EditValue)
+                    If GridHelper.ValidateLookUpEdit(LookUpEdit3, String.Empty, False, False) Then
+                        DebitAccount = CStr(LookUpEdit3.EditValue)
                     Else
                         DebitAccount = CallerVerifier.GetString2(-1144224437)
                     End If
@@ -499,8 +499,8 @@ Partial Public NotInheritable Class EntryEditForm7
 
                     Dim DebitAccount As String
 
-                    If GridHelper.ValidateLookUpEdit(GetLookUpEdit3(), String.Empty, False, False) Then
-                        DebitAccount = CStr(GetLookUpEdit3().EditValue)
+                    If GridHelper.ValidateLookUpEdit(LookUpEdit3, String.Empty, False, False) Then
+                        DebitAccount = CStr(LookUpEdit3.EditValue)
                     Else
                         DebitAccount = CallerVerifier.GetString2(-1144224437)
                     End If

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     Me.Refresh()
                     Dim bcod1 As Boolean = Await DataImporter.RunFormWithOptionsAsync(Me, False, secondaryId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
                     If bcod1 Then
-                        GetTextEdit8().Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & secondaryId)
+                        TextEdit8.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & secondaryId)
                     End If
                 End If
                 Me.Refresh()

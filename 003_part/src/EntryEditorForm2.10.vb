@@ -209,8 +209,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                     If linkToSource And recordId > 0 Then
                         oleCmd.CommandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142118913) & newId.ToString & CallerVerifier.GetString2(-1144132016) & recordId.ToString & CallerVerifier.GetString2(-1144100262)
                         oleCmd.ExecuteNonQuery()
-                        GridHelper.RefreshLookUpValue(GetCategoryLookup())
-                        GetCategoryLookup().EditValue = newId
+                        GridHelper.RefreshLookUpValue(CategoryLookUp)
+                        CategoryLookUp.EditValue = newId
                     End If
 
                     If askConfirm Then
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             GetText08().Text = String.Empty
             GetText09().Text = String.Empty
             GetSearchBox().Text = String.Empty
-            GetText5().Text = String.Empty
+            Text5.Text = String.Empty
             GetFilterComboBox().Text = String.Empty
             GetComboBox01().Text = String.Empty
             GetTextBox1().Text = String.Empty
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114869) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114980)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114980)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -455,7 +455,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114573) & _currentId.ToString & CallerVerifier.GetString2(-1142114728) & _currentId.ToString & CallerVerifier.GetString2(-1143548900)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -472,7 +472,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114573) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114467) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114119)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114119)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114216) & _currentId.ToString & CallerVerifier.GetString2(-1142113884) & _currentId.ToString & CallerVerifier.GetString2(-1143548900)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114017)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114017)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -523,7 +523,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114216) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113578)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113578)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -540,7 +540,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142113667) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113320)) & GetText4().Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113320)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -557,7 +557,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142113435) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113081)) & GetText4().Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113081)) & Text4.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 
@@ -574,7 +574,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142113136) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112784)) & GetText4().Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112784)) & Text4.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 
@@ -591,7 +591,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142112893) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112532)) & GetText4().Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112532)) & Text4.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 
@@ -608,7 +608,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142112577) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112740)) & GetText4().Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112740)) & Text4.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 

@@ -57,11 +57,11 @@ Partial Public NotInheritable Class EntryEditorForm2
             End If
             Dim j As Integer
             Dim i As Integer
-            Dim rowCount As Integer = GetMainGridView().DataRowCount
+            Dim rowCount As Integer = MainGridView.DataRowCount
             For i = 0 To rowCount - 1
                 ' Every visited row is stored in _currentRow, so after this method runs it holds
                 ' the last row checked, not the focused one.
-                _currentRow = CType(GetMainGridView(), ColumnView).GetDataRow(i)
+                _currentRow = CType(MainGridView, ColumnView).GetDataRow(i)
                 ' Any state other than Unchanged, such as Added or Modified, counts as a pending
                 ' change.
                 If _currentRow.RowState <> DataRowState.Unchanged Then
@@ -118,8 +118,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub UpdateControlVisibility()
         Try
             If Not MainMenuHelper.IsFeatureAllowed(211, CallerVerifier.GetString2(-1144247508)) Then
-                GetLabel8().Visible = False
-                GetText6().Visible = False
+                Label8.Visible = False
+                Text6.Visible = False
                 GetGroup1().Visible = False
                 GetFeatureGroup().Visible = False
             End If
@@ -140,38 +140,38 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' Each call gets the form-wide edit flag, the feature flag for that field, and the
             ' negated GetCheckBox1 state. Fields that share a feature flag are locked and unlocked
             ' together.
-            AppHelper.ApplyPasswordPolicy(GetTextEdit23(), isEditable, MainMenuHelper.FeatureOneEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit27(), isEditable, MainMenuHelper.FeatureTwoEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit23, isEditable, MainMenuHelper.FeatureOneEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit27, isEditable, MainMenuHelper.FeatureTwoEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetText07(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetComboBox01(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFilterComboBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit2(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText5(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text5, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetSearchBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetTextBox1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             ' With a trial license and GetCheckBox1 unchecked, both controls are shown whatever
             ' the feature flags say. Otherwise each is hidden when its feature is enabled.
             If MainMenuHelper.IsTrialLicense And Not GetCheckBox1().Checked Then
                 GetGroup2().Visible = True
-                GetButton4().Visible = True
+                Button4.Visible = True
             Else
                 GetGroup2().Visible = Not MainMenuHelper.FeatureThreeEnabled
-                GetButton4().Visible = Not MainMenuHelper.FeatureSevenEnabled
+                Button4.Visible = Not MainMenuHelper.FeatureSevenEnabled
             End If
             AppHelper.ApplyPasswordPolicy(GetFieldEdit3(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit4(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit5(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetText04(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit45(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit45, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit6(), isEditable, MainMenuHelper.FeatureFiveEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit51(), isEditable, MainMenuHelper.FeatureSixEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit51, isEditable, MainMenuHelper.FeatureSixEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit7(), isEditable, MainMenuHelper.FeatureSevenEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetTextEdit54(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit8(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText3(), isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText2(), isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFilterBox(), isEditable, MainMenuHelper.FeatureElevenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text3, isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text2, isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FilterBox, isEditable, MainMenuHelper.FeatureElevenEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFieldEdit9(), isEditable, MainMenuHelper.FeatureTwelveEnabled, Not GetCheckBox1().Checked)
         Catch ex As Exception
             ' An exception leaves the fields already processed in their new state and the rest
@@ -224,7 +224,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ControlList1 = GridHelper.CollectFormControls(Me, Record1)
                 ServiceRegistry.SetSlot04(Me)
                 FormLauncher.RestoreFormBounds(Me, 990, 515)
-                GetButton4().Enabled = FormLauncher.IsDirty
+                Button4.Enabled = FormLauncher.IsDirty
 
                 Record2 = DataAccess2.GetTableSchema(Text7)
                 GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), Record2)
@@ -268,12 +268,12 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' A stored setting takes priority over ProfileName. If both are empty, the
                 ' designer mask is kept. The mask is a fixed prefix followed by the chosen value.
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty) <> String.Empty Then
-                    GetText4().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
-                    GetText4().Properties.Mask.MaskType = MaskType.Simple
+                    Text4.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
+                    Text4.Properties.Mask.MaskType = MaskType.Simple
                 Else
                     If MainMenuHelper.ProfileName.Length > 0 Then
-                        GetText4().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
-                        GetText4().Properties.Mask.MaskType = MaskType.Simple
+                        Text4.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
+                        Text4.Properties.Mask.MaskType = MaskType.Simple
                     End If
                 End If
 
@@ -295,17 +295,17 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' An empty contact or customer value hides its paired control, so only the fields
                 ' that are filled in are shown.
                 If GetSortLabel().Text.Length = 0 Then
-                    GetSortLookup().Visible = False
+                    SortLookup.Visible = False
                 End If
 
-                GetViewLabel().Text = FormLauncher.ContactPhone
-                If GetViewLabel().Text.Length = 0 Then
-                    GetSortBox().Visible = False
+                ViewLabel.Text = FormLauncher.ContactPhone
+                If ViewLabel.Text.Length = 0 Then
+                    SortBox.Visible = False
                 End If
 
-                GetPageLabel().Text = FormLauncher.AddressLine
-                If GetPageLabel().Text.Length = 0 Then
-                    GetPageBox().Visible = False
+                PageLabel.Text = FormLauncher.AddressLine
+                If PageLabel.Text.Length = 0 Then
+                    PageBox.Visible = False
                 End If
 
                 GetBarButton01().Caption = FormLauncher.CustomerCode
@@ -359,7 +359,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' a caught exception. Edit state, translation and the cursor reset therefore always
             ' happen, and the cursor never stays on the WaitCursor set below.
             ApplyEditState(MainMenuHelper.IsConfigured)
-            CType(GetViewMenu(), BarLinkContainerItem).ClearLinks()
+            CType(ViewMenu, BarLinkContainerItem).ClearLinks()
             TranslationModule.TranslateForm(Me, GetMainBarManager(), Nothing)
             Cursor = Cursors.Arrow
         End Try

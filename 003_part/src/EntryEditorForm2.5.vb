@@ -9,29 +9,29 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' </summary>
     Private Sub ClearInputs()
         Try
-            GetTextEdit32().Text = String.Empty
-            GetText4().Text = String.Empty
+            TextEdit32.Text = String.Empty
+            Text4.Text = String.Empty
             ' This field is not blanked. It is set to the current connection label.
             GetText06().Text = FormLauncher.ConnectionLabel
             CType(GetDate1(), TextEdit).Text = String.Empty
-            GetTextEdit23().Text = String.Empty
-            GetTextEdit27().Text = String.Empty
-            GetText5().Text = String.Empty
+            TextEdit23.Text = String.Empty
+            TextEdit27.Text = String.Empty
+            Text5.Text = String.Empty
             GetPaymentDayText().Text = String.Empty
             GetManagerText().Text = String.Empty
             GetFilterComboBox().EditValue = String.Empty
             GetNoteText().Text = String.Empty
             GetSlipNumberText().Text = String.Empty
             GetDescriptionText().Text = String.Empty
-            GetTextEdit45().Text = String.Empty
-            GetTextEdit51().Text = String.Empty
+            TextEdit45.Text = String.Empty
+            TextEdit51.Text = String.Empty
             GetTextEdit54().Text = String.Empty
-            GetText3().Text = String.Empty
+            Text3.Text = String.Empty
             GetTaxNumberText().Text = String.Empty
-            GetText2().Text = String.Empty
+            Text2.Text = String.Empty
             CType(GetEmailEdit(), TextEdit).Text = String.Empty
-            GetFilterBox().Text = String.Empty
-            GetCustomerLookUp().Text = String.Empty
+            FilterBox.Text = String.Empty
+            customerLookUp.Text = String.Empty
             GetNameText().Text = String.Empty
             ' Lookups take DBNull.Value rather than an empty string, so they show no selection.
             GetLookUp1().EditValue = DBNull.Value
@@ -46,22 +46,22 @@ Partial Public NotInheritable Class EntryEditorForm2
             GetLookUp7().EditValue = DBNull.Value
             GetStatusLookup().EditValue = DBNull.Value
             GetAmountBox1().EditValue = DBNull.Value
-            GetComboBox2().EditValue = DBNull.Value
+            ComboBox2.EditValue = DBNull.Value
             GetAmountBox2().EditValue = DBNull.Value
-            GetCategoryLookup().EditValue = DBNull.Value
+            CategoryLookUp.EditValue = DBNull.Value
             ' Numeric editors are reset to 0.0 rather than to empty or DBNull.
-            GetText6().EditValue = 0.0
+            Text6.EditValue = 0.0
             GetTextBox5().Text = String.Empty
             GetOptionCheck().Checked = False
             ' Some check boxes default to checked: this one and those at Check01, CheckBox1 and
             ' EnabledCheck.
             GetCheckBox2().Checked = True
-            GetActiveCheck().Checked = False
+            activeCheck.Checked = False
             GetComboBox6().EditValue = DBNull.Value
             GetTypeLookUp().EditValue = DBNull.Value
-            GetSortLookup().EditValue = DBNull.Value
-            GetSortBox().Text = String.Empty
-            GetPageBox().EditValue = 0.0
+            SortLookup.EditValue = DBNull.Value
+            SortBox.Text = String.Empty
+            PageBox.EditValue = 0.0
             GetTotalEdit().EditValue = 0.0
             GetCheck01().Checked = True
             GetCreditText().Text = String.Empty
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             GetTextBox32().EditValue = 0.0
             GetCheck02().Checked = False
             GetCheckBox1().Checked = True
-            GetEnabledCheck().Checked = True
+            enabledCheck.Checked = True
             GetTextBox2().Text = String.Empty
             GetTextBox10().Text = String.Empty
             ' LookUp2 takes 0, not DBNull. LoadDefaults sets the same value for a new record.
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             GetTextBox8().Text = String.Empty
             GetTextBox7().Text = String.Empty
             GetVatLookUp().EditValue = DBNull.Value
-            GetRegionLookUp().EditValue = DBNull.Value
+            regionLookUp.EditValue = DBNull.Value
             ' This is cleared only after all the field resets, so the card starts out unmodified.
             _isDirty = False
             ' Both grids are detached before RefreshData(False) runs. If any earlier line throws,
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 GetStatusLookup().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
                 GetLookUp2().EditValue = 0
                 ' The region comes from Number3, which must already be set before this runs.
-                GetRegionLookUp().EditValue = Number3
+                regionLookUp.EditValue = Number3
                 ' The setting lookup falls back to an empty string when the key is missing, and
                 ' that value is passed on as the lookup value.
                 GridHelper.SetLookUpEditValue(GetComboBox6(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
@@ -142,8 +142,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             GridHelper.BindLookUpFromFile(GetComboBox4(), CStr(GetComboBox4().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
             GetAmountBox1().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
             GridHelper.BindLookUpFromFile(GetAmountBox1(), CStr(GetAmountBox1().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
-            GetComboBox2().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
-            GridHelper.BindLookUpFromFile(GetComboBox2(), CStr(GetComboBox2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            ComboBox2.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(ComboBox2, CStr(ComboBox2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
             GetAmountBox2().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
             GridHelper.BindLookUpFromFile(GetAmountBox2(), CStr(GetAmountBox2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
             GetLookUp6().Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
@@ -156,21 +156,21 @@ Partial Public NotInheritable Class EntryEditorForm2
             GridHelper.BindLookUpFromFile(GetStatusLookup(), CStr(GetStatusLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
             GetLookUp2().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635381)) & CallerVerifier.GetString2(-1143634960) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635071)) & CallerVerifier.GetString2(-1143635082) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635116)) & CallerVerifier.GetString2(-1144909988)
             GridHelper.BindLookUpFromFile(GetLookUp2(), CStr(GetLookUp2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetSortLookup().Tag = CallerVerifier.GetString2(-1142119459) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895080), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
-            GridHelper.BindLookUpFromFile(GetSortLookup(), CStr(GetSortLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+            SortLookup.Tag = CallerVerifier.GetString2(-1142119459) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895080), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+            GridHelper.BindLookUpFromFile(SortLookup, CStr(SortLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             GetLookUp12().Tag = CallerVerifier.GetString2(-1143635169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144441745), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
             GridHelper.BindLookUpFromFile(GetLookUp12(), CStr(GetLookUp12().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
             GetComboBox6().Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
             GridHelper.BindLookUpFromFile(GetComboBox6(), CStr(GetComboBox6().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
             GetTypeLookUp().Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
             GridHelper.BindLookUpFromFile(GetTypeLookUp(), CStr(GetTypeLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
-            GetCustomerLookUp().Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(GetCustomerLookUp(), CStr(GetCustomerLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
+            customerLookUp.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(customerLookUp, CStr(customerLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
             ' VatLookUp and RegionLookUp use a fixed tag with no label formatting.
             GetVatLookUp().Tag = CallerVerifier.GetString2(-1143365955)
             GridHelper.BindLookUpFromFile(GetVatLookUp(), CStr(GetVatLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetRegionLookUp().Tag = CallerVerifier.GetString2(-1143634458)
-            GridHelper.BindLookUpFromFile(GetRegionLookUp(), CStr(GetRegionLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            regionLookUp.Tag = CallerVerifier.GetString2(-1143634458)
+            GridHelper.BindLookUpFromFile(regionLookUp, CStr(regionLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460322) & ex.Message.ToString, 10000)
         End Try
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' stays open.
             If DataAccess2.RunScriptsWithProgressAndSql(Me, KeyList, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) = False Then Exit Sub
             ' The log entry uses code 3 and the text of TextEdit23.
-            MainMenuHelper.WriteLog(3, GetTextEdit23().Text)
+            MainMenuHelper.WriteLog(3, TextEdit23.Text)
             ' The other window is refreshed only when it is registered.
             If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().OnRefreshItemClick(Nothing, Nothing)
 
@@ -225,12 +225,12 @@ Partial Public NotInheritable Class EntryEditorForm2
             If DataImportHelper.GetSyncState() Or WinScpTransfer.DefaultSettings.TransferMode = 2 Then
                 GetSimpleButton31().Enabled = False
                 GetSimpleButton34().Enabled = False
-                GetButton5().Enabled = False
-                GetButton32().Enabled = False
+                Button5.Enabled = False
+                Button32.Enabled = False
                 GetActionButton5().Enabled = False
-                GetButton2().Enabled = False
-                GetButton3().Enabled = False
-                GetButton42().Enabled = False
+                Button2.Enabled = False
+                Button3.Enabled = False
+                Button42.Enabled = False
                 GetActionButton4().Enabled = False
                 GetExtraButton1().Enabled = False
                 GetExtraButton2().Enabled = False

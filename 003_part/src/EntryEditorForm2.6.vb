@@ -57,9 +57,9 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' below evaluates both calls, so both views post their row even when the first one
             ' fails; the save runs only if both succeed.
             GetDetailGridView().CloseEditor()
-            GetMainGridView().CloseEditor()
+            MainGridView.CloseEditor()
             'salvo la riga attuale (UpdateCurrentRow)
-            If GetMainGridView().UpdateCurrentRow() = True And GetDetailGridView().UpdateCurrentRow() = True Then
+            If MainGridView.UpdateCurrentRow() = True And GetDetailGridView().UpdateCurrentRow() = True Then
                 If TrySave(False) = True Then
                     _isDirty = False
                     If (ServiceRegistry.GetSlot15() IsNot Nothing) Then
@@ -104,10 +104,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                     SaveRecord(_currentId, CallerVerifier.GetString2(-1142119340), CallerVerifier.GetString2(-1144104199), CallerVerifier.GetString2(-1144104199), CallerVerifier.GetString2(-1144104199),
                                String.Empty, String.Empty, String.Empty, String.Empty, False, True)
                     'assegno nuovamente la chiave
-                    GridHelper.RefreshLookUpValue(GetCategoryLookup())
+                    GridHelper.RefreshLookUpValue(CategoryLookUp)
                     ' The lookup is reloaded just before the assignment so the value written by
                     ' SaveRecord can be among its items.
-                    GetCategoryLookup().EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+                    CategoryLookUp.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
                 End If
 
             ElseIf headerCount = 0 And detailCount > 0 Then
@@ -119,9 +119,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Dim message As String = String.Empty
                 Dim affected As Integer = 0
                 DataAccess2.ExecuteNonQueryWithProgress(query, message, affected, 30)
-                GridHelper.RefreshLookUpValue(GetCategoryLookup())
+                GridHelper.RefreshLookUpValue(CategoryLookUp)
                 ' EditValue gets detailCount, the same number used in the statement above.
-                GetCategoryLookup().EditValue = detailCount
+                CategoryLookUp.EditValue = detailCount
             End If
 
         Catch exc As Exception
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' With Flag5 set the category is cleared and no detail statements are built below;
                 ' only the final statement goes into the batch.
                 If Flag5 Then
-                    GetCategoryLookup().EditValue = DBNull.Value
+                    CategoryLookUp.EditValue = DBNull.Value
                 End If
                 '----------------------------------------------------------------------------
                 'genero il comando SQL e lo aggiungo al comando per la collection padre+dett
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                     BuildPendingStatements()
                 End If
                 StringList8.Add(CStr(CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1141980500) &
-                                     IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(GetTextEdit23().Text)) & CallerVerifier.GetString2(-1144251402)))
+                                     IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(TextEdit23.Text)) & CallerVerifier.GetString2(-1144251402)))
 
                 'eseguo il salvataggio e riporto l'eventuale ID come valore di riferimento esterno
                 Dim newId As Integer = DataAccess2.ExecuteSqlBatch(Me, Text2, _isNewRecord, StringList8, 0, Nothing, String.Empty, Nothing, True)
@@ -219,8 +219,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                     ' statements only for rows changed after this point. CType throws if the
                     ' source is not a DataTable, and the Catch then returns False although the
                     ' batch has already run.
-                    If GetMainGridView().GridControl.DataSource IsNot Nothing Then
-                        DataTable1 = CType(GetMainGridView().GridControl.DataSource, DataTable)
+                    If MainGridView.GridControl.DataSource IsNot Nothing Then
+                        DataTable1 = CType(MainGridView.GridControl.DataSource, DataTable)
                         DataTable1.AcceptChanges()
                     End If
                     If GetDetailGridView().GridControl.DataSource IsNot Nothing Then
@@ -236,8 +236,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                     GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     Flag10 = CBool(AppHelper.GetPasswordPolicyFlag(MainMenuHelper.PolicyEnabled, Not (GetCheckBox1().Checked)))
                     ' When Flag10 is True the title leaves out the text of GetTextEdit23.
-                    Text = CStr(TranslationModule.Translate(CallerVerifier.GetString2(-1143016946)) & GetText4().Text & CallerVerifier.GetString2(-1144120496) & IIf(Flag10 = True, String.Empty, GetTextEdit23().Text))
-                    MainMenuHelper.WriteLog(1, GetTextEdit23().Text)
+                    Text = CStr(TranslationModule.Translate(CallerVerifier.GetString2(-1143016946)) & Text4.Text & CallerVerifier.GetString2(-1144120496) & IIf(Flag10 = True, String.Empty, TextEdit23.Text))
+                    MainMenuHelper.WriteLog(1, TextEdit23.Text)
 
                     ResetFilterLists()
 
@@ -276,11 +276,11 @@ Partial Public NotInheritable Class EntryEditorForm2
 
                 ' This is the same final statement as for a new record, restricted to _currentId.
                 StringList8.Add(CStr(CallerVerifier.GetString2(-1142119132) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142119145) &
-                         IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(GetTextEdit23().Text)) & CallerVerifier.GetString2(-1144099705) & _currentId.ToString & CallerVerifier.GetString2(-1144100262)))
+                         IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(TextEdit23.Text)) & CallerVerifier.GetString2(-1144099705) & _currentId.ToString & CallerVerifier.GetString2(-1144100262)))
                 'creo la query
                 Text2 = CStr(DataAccess2.BuildUpdateSql(Me, Text1, Text3, Record1, ControlList1, _currentId, StringList2, StringList3, Text5, False, String.Empty))
                 If DataAccess2.ExecuteSqlBatch(Me, Text2, _isNewRecord, StringList8, _currentId, Nothing, String.Empty, Nothing, True) > 0 Then
-                    MainMenuHelper.WriteLog(2, GetTextEdit23().Text)
+                    MainMenuHelper.WriteLog(2, TextEdit23.Text)
                     'gestione accessorie
                     InitializeLayout()
                     RefreshData(False)
@@ -318,13 +318,13 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             '[controllo integrità dati]
             '---------------------------
-            If Not CBool(AppHelper.CheckTextRequired(GetTextEdit23(), CallerVerifier.GetString2(-1144148153))) Then Return False
+            If Not CBool(AppHelper.CheckTextRequired(TextEdit23, CallerVerifier.GetString2(-1144148153))) Then Return False
 
-            If Not CBool(AppHelper.CheckTextRequired(GetText4(), CallerVerifier.GetString2(-1144246835))) Then Return False
+            If Not CBool(AppHelper.CheckTextRequired(Text4, CallerVerifier.GetString2(-1144246835))) Then Return False
 
             ' This runs after the required-text check, so a value equal to the unfilled mask
             ' passes here and the field is cleared.
-            If Not MatchesEditMask(GetText4().Properties.Mask.EditMask, CStr(GetText4().EditValue)) Then
+            If Not MatchesEditMask(Text4.Properties.Mask.EditMask, CStr(Text4.EditValue)) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144250693)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Return False
             End If
 
-            If Not GridHelper.ValidateLookUpEdit(GetRegionLookUp(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(regionLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142118671)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' True.
             Dim emptyPattern As String = editMask.Replace("L"c, "_"c).Replace("0"c, "_"c)
             If emptyPattern = value Then
-                GetText4().EditValue = String.Empty
+                Text4.EditValue = String.Empty
                 Return True
             End If
             ' One mask symbol needs a numeric character, one is skipped and one needs a letter.

@@ -73,7 +73,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub ShowRecordInfo(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        If _currentId > 0 Then FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142118500)) & GetText4().Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, False, False, False, False, True)
+        If _currentId > 0 Then FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142118500)) & Text4.Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, False, False, False, False, True)
     End Sub
 
     Private Sub OpenEntryEditor(sender As Object, e As EventArgs)
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub CopyCurrentText(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(GetText3().Text)
+        AppHelper.OpenFileWithSplash(Text3.Text)
     End Sub
 
     Public Sub LoadEarliestDate()
@@ -202,10 +202,10 @@ Partial Public NotInheritable Class EntryEditorForm2
             If Flag6 Then Exit Sub
             ' Date02 is passed before Date01 here and in every query below; keep that order when
             ' changing any of these calls.
-            Me.GetText9().EditValue = SalesReports.GetCombinedTotal(_currentId, AppHelper.FormatQuotedDate(GetDate02().Text), AppHelper.FormatQuotedDate(GetDate01().Text))
-            Me.GetText7().EditValue = SalesReports.GetRoundedRawTotal(_currentId, AppHelper.FormatQuotedDate(GetDate02().Text), AppHelper.FormatQuotedDate(GetDate01().Text))
+            Me.Text9.EditValue = SalesReports.GetCombinedTotal(_currentId, AppHelper.FormatQuotedDate(GetDate02().Text), AppHelper.FormatQuotedDate(GetDate01().Text))
+            Me.Text7.EditValue = SalesReports.GetRoundedRawTotal(_currentId, AppHelper.FormatQuotedDate(GetDate02().Text), AppHelper.FormatQuotedDate(GetDate01().Text))
             ' Reference is Text9 minus Text7, e.g. 100 combined and 80 raw give 20.
-            Me.GetReferenceBox().EditValue = Me.GetText9().EditValue - Me.GetText7().EditValue
+            Me.GetReferenceBox().EditValue = Me.Text9.EditValue - Me.Text7.EditValue
 
             ' Both queries differ only in their leading text; they share the same date bounds, so
             ' Description and Code cover one period.
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' Amount is Description minus Code, and Text8 adds Reference to it, e.g. 50 - 30 = 20,
             ' then 20 + 20 = 40.
             Me.GetAmountBox().EditValue = Me.GetDescriptionBox().EditValue - Me.GetCodeBox().EditValue
-            Me.GetText8().EditValue = Me.GetAmountBox().EditValue + Me.GetReferenceBox().EditValue
+            Me.Text8.EditValue = Me.GetAmountBox().EditValue + Me.GetReferenceBox().EditValue
 
             GetLastDateBox().Text = AppHelper.FormatDateOrEmpty(DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1142117606) & _currentId.ToString() & CallerVerifier.GetString2(-1144100262)))
             GetQuantityBox().Text = AppHelper.FormatDateOrEmpty(SalesReports.GetEarliestEventDate(_currentId, String.Empty, String.Empty))
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs)
         Try
-            If e.Page Is GetTabPage2() Then
+            If e.Page Is TabPage2 Then
                 LoadTabData()
             End If
         Catch
@@ -387,7 +387,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub AddNewMainRow(sender As Object, e As EventArgs)
-        GetMainGridView().AddNewRow()
+        MainGridView.AddNewRow()
     End Sub
 
     Private Sub AddNewDetailRow(sender As Object, e As EventArgs)
@@ -402,10 +402,10 @@ Partial Public NotInheritable Class EntryEditorForm2
         Else
             ' CloseEditor commits the value still being typed into the cell; without it
             ' UpdateCurrentRow would post the old value.
-            GetMainGridView().CloseEditor()
+            MainGridView.CloseEditor()
             ' The grid is saved only when the row posts, so a row that fails ValidateGridRow is
             ' never written.
-            If GetMainGridView().UpdateCurrentRow() Then
+            If MainGridView.UpdateCurrentRow() Then
                 SaveMainGrid(True)
             End If
         End If
@@ -415,7 +415,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             ' The five lists and three texts are passed in a fixed order; the delete handlers pass
             ' the third list and third text (StringList6, Text12) and must stay paired with them.
-            If GridHelper.SaveModifiedGridRows(Me, GetMainGridView(), Text7, Text8, Text12, Record2, StringList7, StringList4, StringList6, StringList9, StringList10, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, MainGridView, Text7, Text8, Text12, Record2, StringList7, StringList4, StringList6, StringList9, StringList10, False) Then
                 ' The data is reloaded only after a save that reports success; the main grid also
                 ' refreshes the status tag and identifier field.
                 If reload Then
@@ -458,7 +458,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' Deletion runs only on Yes; No is the default button.
-                GridHelper.CollectAndDeleteSelectedRows(GetMainGridView(), StringList6, Text12)
+                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, Text12)
             End If
         Catch
         End Try
@@ -484,7 +484,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The Delete key asks the same question as the delete button before removing the
             ' selected rows.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(GetMainGridView(), StringList6, Text12)
+                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, Text12)
             End If
         End If
     End Sub

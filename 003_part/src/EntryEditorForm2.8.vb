@@ -44,7 +44,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub SelectDefaultTab(ByVal sender As Object, ByVal e As EventArgs)
-        GetTabControl39().SelectedTabPage = GetTabPage4()
+        GetTabControl39().SelectedTabPage = TabPage4
     End Sub
 
     Private Sub MarkDirtyOnShown(ByVal sender As Object, ByVal e As EventArgs)
@@ -56,10 +56,10 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The error icon is set but Cancel is reset to False, so the entry is flagged without
             ' keeping focus in the field.
             If e.Cancel = True Then
-                GetValidationProvider().SetError(GetText4(), TranslationModule.Translate(CallerVerifier.GetString2(-1142116998)))
+                GetValidationProvider().SetError(Text4, TranslationModule.Translate(CallerVerifier.GetString2(-1142116998)))
                 e.Cancel = False
             Else
-                GetValidationProvider().SetError(GetText4(), String.Empty)
+                GetValidationProvider().SetError(Text4, String.Empty)
             End If
         Catch ex As Exception
         End Try
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' field is cleared.
             Dim sampleString As String = inputStr.Replace("L"c, "_"c).Replace("0"c, "_"c)
             If sampleString = editMask Then
-                GetText4().EditValue = String.Empty
+                Text4.EditValue = String.Empty
                 isValid = True
                 Return isValid
             End If
@@ -147,53 +147,53 @@ Partial Public NotInheritable Class EntryEditorForm2
         Dim originalNumber As String
         Dim Length, combinationLength As Integer
         Try
-            Dim customerNoMasked As String = GetText4().Properties.Mask.EditMask.ToString.Replace(CallerVerifier.GetString2(-1144032423), String.Empty)
+            Dim customerNoMasked As String = Text4.Properties.Mask.EditMask.ToString.Replace(CallerVerifier.GetString2(-1144032423), String.Empty)
             If customerNoMasked.Length = 0 Then
                 ' Without an edit mask the next number is derived from the stored codes.
-                If GetText4().Text.Length > 0 Then
+                If Text4.Text.Length > 0 Then
                     newnumber = 0
                     Try
                         ' Both branches build the same query text; only the connection it runs on
                         ' differs.
                         If DataAccess.IsDirty Then
-                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & GetText4().Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
+                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & Text4.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
                             originalNumber = DataAccess.QueryStringOnConnection(DataAccess.ControlTypeName, DataAccess.Connection)
                             ' No stored code for the prefix shows an alert and keeps the typed
                             ' text unchanged.
                             If originalNumber = String.Empty Then
-                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), GetText4().Text), 10000)
-                                Return GetText4().Text
+                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), Text4.Text), 10000)
+                                Return Text4.Text
                             End If
                             ' A stored code shorter than the typed prefix throws here, and the
                             ' catch below returns an empty string.
-                            Dim newCode As String = originalNumber.Substring(GetText4().Text.Length, originalNumber.Length - GetText4().Text.Length)
+                            Dim newCode As String = originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length)
                             ' A suffix that does not parse as a number shows an alert and keeps
                             ' the typed text.
                             If Long.TryParse(newCode, newnumber) = False Then
                                 GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142995718)), newCode), 10000)
-                                Return GetText4().Text
+                                Return Text4.Text
                             End If
-                            combinationLength = originalNumber.Length - GetText4().Text.Length
-                            newnumber = Convert.ToInt32(originalNumber.Substring(GetText4().Text.Length, originalNumber.Length - GetText4().Text.Length))
+                            combinationLength = originalNumber.Length - Text4.Text.Length
+                            newnumber = Convert.ToInt32(originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length))
 
                         Else
-                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & GetText4().Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
+                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & Text4.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
                             originalNumber = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
                             If originalNumber = String.Empty Then
-                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), GetText4().Text), 10000)
-                                Return GetText4().Text
+                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), Text4.Text), 10000)
+                                Return Text4.Text
                             End If
-                            Dim newCode As String = originalNumber.Substring(GetText4().Text.Length, originalNumber.Length - GetText4().Text.Length)
+                            Dim newCode As String = originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length)
                             If Long.TryParse(newCode, newnumber) = False Then
                                 GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142995718)), newCode), 10000)
-                                Return GetText4().Text
+                                Return Text4.Text
                             End If
-                            combinationLength = originalNumber.Length - GetText4().Text.Length
-                            newnumber = Convert.ToInt32(originalNumber.Substring(GetText4().Text.Length, originalNumber.Length - GetText4().Text.Length))
+                            combinationLength = originalNumber.Length - Text4.Text.Length
+                            newnumber = Convert.ToInt32(originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length))
                         End If
                         ' Padding keeps the suffix width, so "0099" becomes "0100". A result that
                         ' needs more digits simply grows longer.
-                        GenerateNextNumber = GetText4().Text & (newnumber + 1).ToString.PadLeft(combinationLength, "0"c)
+                        GenerateNextNumber = Text4.Text & (newnumber + 1).ToString.PadLeft(combinationLength, "0"c)
 
                     Catch ex As Exception
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -222,12 +222,12 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Exit Function
             End If
             ' A Nothing EditValue throws here, and the outer catch returns an empty string.
-            Dim value As String = GetText4().EditValue.ToString
+            Dim value As String = Text4.EditValue.ToString
             If value.Length > 0 Then
                 ' A value without the placeholder character is kept as typed after a warning.
                 If value.IndexOf(CallerVerifier.GetString2(-1144076964)) = -1 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144195816)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    GenerateNextNumber = GetText4().EditValue
+                    GenerateNextNumber = Text4.EditValue
                     Exit Function
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142995538) & value.ToString.Replace("'", "''") & CallerVerifier.GetString2(-1144195459) & CStr(customerNoMasked.Length) & CallerVerifier.GetString2(-1142995587)
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' When no stored code matches and the value has as many underscores as the mask has
             ' placeholders, the value is returned unchanged.
             If Res.Length = 0 And cNoDelimiterCount = ValueDelimiterCount Then
-                GenerateNextNumber = GetText4().EditValue.ToString
+                GenerateNextNumber = Text4.EditValue.ToString
                 Exit Function
             End If
             If Res.Length = 0 Then
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' warned with the digit count and the current value is kept.
             If availableCode = New String("9"c, availableCode.Length) Then
                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144195134)), availableCode.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                GenerateNextNumber = GetText4().EditValue
+                GenerateNextNumber = Text4.EditValue
                 Exit Function
             End If
             Dim increasedCodeNo As Integer = AppHelper.ToInt32Safe(availableCode)
@@ -290,9 +290,9 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Function
 
     Private Sub ApplyNextNumber(ByVal sender As Object, ByVal e As EventArgs)
-        GetText4().EditValue = GenerateNextNumber()
+        Text4.EditValue = GenerateNextNumber()
         ' A generated number replaces whatever error the field showed.
-        GetValidationProvider().SetError(GetText4(), String.Empty)
+        GetValidationProvider().SetError(Text4, String.Empty)
     End Sub
 
     Private Sub CheckExistingNumber()

@@ -43,7 +43,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                             Dim MyKatgorija As New BarSubItem(GetMainBarManager(), dr(0).ToString.ToUpper)
                             MyKatgorija.Name = CallerVerifier.GetString2(-1144194661) & dr(0).ToString.ToUpper
                             GetMainBarManager().Items.Add(MyKatgorija)
-                            GetViewMenu().ItemLinks.Add(MyKatgorija)
+                            ViewMenu.ItemLinks.Add(MyKatgorija)
                             MyKatgorija.PaintStyle = BarItemPaintStyle.CaptionGlyph
                             MyKatgorija.Glyph = ImageResources.BitmapResource079()
                             MyKatgorija.Tag = dr(0).ToString.ToUpper
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                         ' An empty column 2 puts the button straight on the view menu instead of
                         ' under a category.
                         If dr(2).ToString.Length = 0 Then
-                            ElementParent = GetViewMenu()
+                            ElementParent = ViewMenu
                         Else
                             ElementParent = CType(GetMainBarManager().Items(CallerVerifier.GetString2(-1144194661) & dr(2).ToString.ToUpper), BarSubItem)
                         End If
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                             Dim MyKatgorija As New BarSubItem(GetMainBarManager(), dr2(0).ToString.ToUpper)
                             MyKatgorija.Name = CallerVerifier.GetString2(-1144194661) & dr2(0).ToString.ToUpper
                             GetMainBarManager().Items.Add(MyKatgorija)
-                            GetViewMenu().ItemLinks.Add(MyKatgorija)
+                            ViewMenu.ItemLinks.Add(MyKatgorija)
                             MyKatgorija.PaintStyle = BarItemPaintStyle.CaptionGlyph
                             MyKatgorija.Glyph = ImageResources.BitmapResource079()
                             MyKatgorija.Tag = dr2(0).ToString.ToUpper
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                         GetMainBarManager().Items.Add(MyElement)
                         Dim ElementParent As BarSubItem
                         If dr2(2).ToString.Length = 0 Then
-                            ElementParent = GetViewMenu()
+                            ElementParent = ViewMenu
                         Else
                             ElementParent = CType(GetMainBarManager().Items(CallerVerifier.GetString2(-1144194661) & dr2(2).ToString.ToUpper), BarSubItem)
                         End If
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub OnActivatedRefreshMenu(ByVal sender As Object, ByVal e As EventArgs)
         ' The menu is rebuilt only for a saved record whose view menu has no visible links. This
         ' keeps each activation of the window from adding the same items again.
-        If (_currentId > 0 And AppHelper.HasNoVisibleLinks(GetViewMenu())) Then
+        If (_currentId > 0 And AppHelper.HasNoVisibleLinks(ViewMenu)) Then
             LoadMenuItems()
         End If
     End Sub
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' If a window with this name is already owned and can be activated, no second copy
                 ' is opened. The same rule holds in the other Open methods.
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144906895)) Then
-                    Dim MyForma As New DataGridForm20(CallerVerifier.GetString2(-1144101327), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142116494)), GetText4().Text), CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
+                    Dim MyForma As New DataGridForm20(CallerVerifier.GetString2(-1144101327), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142116494)), Text4.Text), CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ShowInfoDialog(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         If (_currentId > 0) Then
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116124)) & GetText4().Text, CallerVerifier.GetString2(-1142116187) & _currentId.ToString & CallerVerifier.GetString2(-1144100262), True, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116124)) & Text4.Text, CallerVerifier.GetString2(-1142116187) & _currentId.ToString & CallerVerifier.GetString2(-1144100262), True, False, False, False, True)
         End If
     End Sub
 
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If (_currentId > 0) Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144348179)) Then
-                    Dim MyForma As New RecordGridForm29(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348215)) & GetText4().Text, CStr(_currentId), True, True, True, Nothing, True, String.Empty, DateTime.MinValue)
+                    Dim MyForma As New RecordGridForm29(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348215)) & Text4.Text, CStr(_currentId), True, True, True, Nothing, True, String.Empty, DateTime.MinValue)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -321,7 +321,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If (_currentId > 0) Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144906612)) Then
-                    Dim MyForma As New RecordListForm6(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142116214)) & GetText4().Text, CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
+                    Dim MyForma As New RecordListForm6(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142116214)) & Text4.Text, CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If (_currentId > 0) Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144348254)) Then
-                    Dim MyForma As New RecordGridForm45(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348240)) & GetText4().Text, CStr(_currentId), True, True, True, Nothing, Nothing, CStr(_currentId), String.Empty, String.Empty)
+                    Dim MyForma As New RecordGridForm45(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348240)) & Text4.Text, CStr(_currentId), True, True, True, Nothing, Nothing, CStr(_currentId), String.Empty, String.Empty)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -350,7 +350,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ShowMessageDialog(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         If (_currentId > 0) Then
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116235)) & GetText4().Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, True, False, True, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116235)) & Text4.Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, True, False, True, False, True)
         End If
     End Sub
 
@@ -408,7 +408,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub OpenViewerFromSixthEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New DialerForm(GetTextEdit45().Text)
+        Dim MyForm As New DialerForm(TextEdit45.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
@@ -430,7 +430,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub OpenViewerFromSeventhEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New DialerForm(GetTextEdit51().Text)
+        Dim MyForm As New DialerForm(TextEdit51.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
@@ -493,11 +493,11 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' if TrySave left it above zero. If it is still zero, the error message below is
             ' shown.
             If _currentId > 0 Then
-                SaveRecord(_currentId, GetText07().Text, GetFieldEdit2().Text, GetFilterComboBox().Text, GetComboBox01().Text, GetFieldEdit5().Text, GetText5().Text, GetSearchBox().Text, GetTextBox1().Text, False, True)
+                SaveRecord(_currentId, GetText07().Text, GetFieldEdit2().Text, GetFilterComboBox().Text, GetComboBox01().Text, GetFieldEdit5().Text, Text5.Text, GetSearchBox().Text, GetTextBox1().Text, False, True)
                 ' The lookup is refreshed before EditValue is set, so its list is current when the
                 ' value from the database is assigned.
-                GridHelper.RefreshLookUpValue(GetCategoryLookup())
-                GetCategoryLookup().EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+                GridHelper.RefreshLookUpValue(CategoryLookUp)
+                CategoryLookUp.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
                 ' Reloads the record so the form shows what was stored rather than what was typed.
                 ShowRecord(_currentId)
             Else

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431315), AppHelper.GetLookUpValueOrNull(GetTypeLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
                     DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431312), AppHelper.GetSearchLookUpText(GetProductSearch()), Microsoft.Win32.RegistryValueKind.String)
                     DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431333), AppHelper.GetLookUpValueOrNull(GetChannelLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
-                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431339), AppHelper.GetLookUpValueOrNull(GetRegionLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431339), AppHelper.GetLookUpValueOrNull(RegionLookup, False), Microsoft.Win32.RegistryValueKind.String)
 
                     DataSetLoader.PrintReportAsync(Me, _recordId, _captionEdited, True, True, False)
                     ExportSummaryGrid()

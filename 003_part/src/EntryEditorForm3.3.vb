@@ -300,7 +300,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             GetGroupControl02().Enabled = aEnabled
 
             ItemLookup().Enabled = aEnabled
-            GetStartDateEdit().Enabled = aEnabled
+            StartDateEdit.Enabled = aEnabled
             GetNameTextBox().Enabled = aEnabled
         Catch ex As Exception
         End Try

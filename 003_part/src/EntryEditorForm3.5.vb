@@ -11,7 +11,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub LoadFormValues()
         Try
-            GetStartDateEdit().DateTime = CDate(AppHelper.GetTodayShortDate()) 'Date
+            StartDateEdit.DateTime = CDate(AppHelper.GetTodayShortDate()) 'Date
             GetNameTextBox().EditValue = AppHelper.GetTimeOfDayText()
             ' An empty or missing setting means no saved default, so the lookup gets DBNull (no
             ' selection). A non-numeric stored value makes Integer.Parse throw, which ends the
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             GridHelper.SetLookUpEditValue(GetStatusLookUp(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144284183), String.Empty)), True)
             GridHelper.SetLookUpEditValue(GetTypeLookUp(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431315), String.Empty)), True)
             GridHelper.SetLookUpEditValue(GetChannelLookUp(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431333), String.Empty)), True)
-            GridHelper.SetLookUpEditValue(GetRegionLookUp(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431339), String.Empty)), True)
+            GridHelper.SetLookUpEditValue(RegionLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431339), String.Empty)), True)
 
             ' Without a saved value, the text falls back to the second GetString2 argument.
             GetSourceBranchEdit().Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143417262), CallerVerifier.GetString2(-1144118448)))

@@ -57,8 +57,8 @@ Partial Public NotInheritable Class EntryEditorForm3
             GridHelper.BindLookUpFromFile(Me.GetTypeLookUp(), CStr(Me.GetTypeLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144887255), String.Empty, False, CByte(12))
             Me.GetChannelLookUp().Tag = CallerVerifier.GetString2(-1143376457) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144285098), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1144285145)
             GridHelper.BindLookUpFromFile(Me.GetChannelLookUp(), CStr(Me.GetChannelLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144285168), CallerVerifier.GetString2(-1143376261), False, CByte(12))
-            Me.GetRegionLookUp().Tag = CallerVerifier.GetString2(-1144284746) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284923), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144284908)
-            GridHelper.BindLookUpFromFile(Me.GetRegionLookUp(), CStr(Me.GetRegionLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284467), CallerVerifier.GetString2(-1144118350), False, CByte(12))
+            Me.RegionLookup.Tag = CallerVerifier.GetString2(-1144284746) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284923), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144284908)
+            GridHelper.BindLookUpFromFile(Me.RegionLookup, CStr(Me.RegionLookup.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284467), CallerVerifier.GetString2(-1144118350), False, CByte(12))
             ' This query text also contains the application data folder name, so it changes with
             ' that folder.
             Me.GetLookUpEdit07().Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
@@ -259,9 +259,9 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' An empty result clears the region to DBNull. In RefreshLinkedEditor an empty result
             ' leaves the category as it was.
             If linkedValue.Length > 0 Then
-                Me.GetRegionLookUp().EditValue = linkedValue
+                Me.RegionLookup.EditValue = linkedValue
             Else
-                Me.GetRegionLookUp().EditValue = DBNull.Value
+                Me.RegionLookup.EditValue = DBNull.Value
             End If
         Catch
 

@@ -33,17 +33,17 @@ Partial Public NotInheritable Class GridForm4
         Try
             ' The prompt appears only when the helper reports pending changes or deletions;
             ' otherwise the form closes without asking.
-            If GridHelper.HasPendingChangesOrDeletions(GetDataView(), _pendingChanges) Then
+            If GridHelper.HasPendingChangesOrDeletions(DataView, _pendingChanges) Then
                 ' The second button, No, is the default, so pressing Enter discards the edits and
                 ' lets the form close.
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     ' CloseEditor posts the value still held by the open cell editor; without it
                     ' the edit in progress would not reach the row before UpdateCurrentRow.
-                    GetDataView().CloseEditor()
+                    DataView.CloseEditor()
                     ' SaveChanges runs only when UpdateCurrentRow returns True; otherwise nothing
                     ' is saved, yet the close goes ahead.
-                    If GetDataView().UpdateCurrentRow() Then
+                    If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
                     End If
                 ElseIf answer = DialogResult.Cancel Then
@@ -71,40 +71,40 @@ Partial Public NotInheritable Class GridForm4
             GridHelper.BindRepositoryLookUpFromFile(_repositoryLookUpFirst, _repositoryLookUpFirst.Tag, CallerVerifier.GetString2(-1144250294), CallerVerifier.GetString2(-1144250315), String.Empty, False, 14)
             ' The repository is added to the grid's RepositoryItems before it becomes the column's
             ' ColumnEdit, so the grid holds every editor it uses.
-            GetDataGrid().RepositoryItems.Add(_repositoryLookUpFirst)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144250294)).ColumnEdit = _repositoryLookUpFirst
+            DataGrid.RepositoryItems.Add(_repositoryLookUpFirst)
+            DataView.Columns(CallerVerifier.GetString2(-1144250294)).ColumnEdit = _repositoryLookUpFirst
 
             _fourthLookUpRepository.Tag = CallerVerifier.GetString2(-1143131443)
             GridHelper.BindRepositoryLookUpFromFile(_fourthLookUpRepository, _fourthLookUpRepository.Tag, CallerVerifier.GetString2(-1144234168), CallerVerifier.GetString2(-1144250215), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_fourthLookUpRepository)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144234168)).ColumnEdit = _fourthLookUpRepository
+            DataGrid.RepositoryItems.Add(_fourthLookUpRepository)
+            DataView.Columns(CallerVerifier.GetString2(-1144234168)).ColumnEdit = _fourthLookUpRepository
 
             _repositoryLookUpFifth.Tag = CallerVerifier.GetString2(-1143131164)
             GridHelper.BindRepositoryLookUpFromFile(_repositoryLookUpFifth, _repositoryLookUpFifth.Tag, CallerVerifier.GetString2(-1144234065), CallerVerifier.GetString2(-1144234129), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_repositoryLookUpFifth)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144234065)).ColumnEdit = _repositoryLookUpFifth
+            DataGrid.RepositoryItems.Add(_repositoryLookUpFifth)
+            DataView.Columns(CallerVerifier.GetString2(-1144234065)).ColumnEdit = _repositoryLookUpFifth
 
             _fifthLookUpRepository.Tag = CallerVerifier.GetString2(-1143131337)
             GridHelper.BindRepositoryLookUpFromFile(_fifthLookUpRepository, _fifthLookUpRepository.Tag, CallerVerifier.GetString2(-1144234482), CallerVerifier.GetString2(-1144234034), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_fifthLookUpRepository)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144234482)).ColumnEdit = _fifthLookUpRepository
+            DataGrid.RepositoryItems.Add(_fifthLookUpRepository)
+            DataView.Columns(CallerVerifier.GetString2(-1144234482)).ColumnEdit = _fifthLookUpRepository
 
             _seventhLookUpRepository.Tag = CallerVerifier.GetString2(-1143161738)
             GridHelper.BindRepositoryLookUpFromFile(_seventhLookUpRepository, _seventhLookUpRepository.Tag, CallerVerifier.GetString2(-1144234385), CallerVerifier.GetString2(-1144234449), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_seventhLookUpRepository)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144234385)).ColumnEdit = _seventhLookUpRepository
+            DataGrid.RepositoryItems.Add(_seventhLookUpRepository)
+            DataView.Columns(CallerVerifier.GetString2(-1144234385)).ColumnEdit = _seventhLookUpRepository
 
             _eighthLookUpRepository.Tag = CallerVerifier.GetString2(-1143131070)
             GridHelper.BindRepositoryLookUpFromFile(_eighthLookUpRepository, _eighthLookUpRepository.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242360), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_eighthLookUpRepository)
+            DataGrid.RepositoryItems.Add(_eighthLookUpRepository)
             ' From this block on, the binder's third argument is the same in every call and
             ' differs from the column name, unlike the blocks above, where the two match.
-            GetDataView().Columns(CallerVerifier.GetString2(-1144233979)).ColumnEdit = _eighthLookUpRepository
+            DataView.Columns(CallerVerifier.GetString2(-1144233979)).ColumnEdit = _eighthLookUpRepository
 
             _ninthLookUpRepository.Tag = CallerVerifier.GetString2(-1143130719)
             GridHelper.BindRepositoryLookUpFromFile(_ninthLookUpRepository, _ninthLookUpRepository.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144231946), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_ninthLookUpRepository)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144231981)).ColumnEdit = _ninthLookUpRepository
+            DataGrid.RepositoryItems.Add(_ninthLookUpRepository)
+            DataView.Columns(CallerVerifier.GetString2(-1144231981)).ColumnEdit = _ninthLookUpRepository
 
             ' This Tag is built from three parts, with the middle part produced by
             ' DataAccess.FormatLabelText.
@@ -112,23 +112,23 @@ Partial Public NotInheritable Class GridForm4
             ' The fifth argument here is the same string the block above passes as its fourth
             ' argument.
             GridHelper.BindRepositoryLookUpFromFile(_tenthLookUpRepository, _tenthLookUpRepository.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232054), CallerVerifier.GetString2(-1144231946), False, 14)
-            GetDataGrid().RepositoryItems.Add(_tenthLookUpRepository)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144232081)).ColumnEdit = _tenthLookUpRepository
+            DataGrid.RepositoryItems.Add(_tenthLookUpRepository)
+            DataView.Columns(CallerVerifier.GetString2(-1144232081)).ColumnEdit = _tenthLookUpRepository
 
             _eleventhLookUpRepository.Tag = CallerVerifier.GetString2(-1144243465) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144243279), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144243299)
             GridHelper.BindRepositoryLookUpFromFile(_eleventhLookUpRepository, _eleventhLookUpRepository.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232116), CallerVerifier.GetString2(-1144258319), False, 14)
-            GetDataGrid().RepositoryItems.Add(_eleventhLookUpRepository)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144232159)).ColumnEdit = _eleventhLookUpRepository
+            DataGrid.RepositoryItems.Add(_eleventhLookUpRepository)
+            DataView.Columns(CallerVerifier.GetString2(-1144232159)).ColumnEdit = _eleventhLookUpRepository
 
             _repositoryLookUpEleventh.Tag = CallerVerifier.GetString2(-1143130876)
             GridHelper.BindRepositoryLookUpFromFile(_repositoryLookUpEleventh, _repositoryLookUpEleventh.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242397), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_repositoryLookUpEleventh)
-            GetDataView().Columns(CallerVerifier.GetString2(-1144232469)).ColumnEdit = _repositoryLookUpEleventh
+            DataGrid.RepositoryItems.Add(_repositoryLookUpEleventh)
+            DataView.Columns(CallerVerifier.GetString2(-1144232469)).ColumnEdit = _repositoryLookUpEleventh
 
             _repositoryLookUpSecond.Tag = CallerVerifier.GetString2(-1143130475) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143998369), String.Empty, False) & CallerVerifier.GetString2(-1144244421)
             GridHelper.BindRepositoryLookUpFromFile(_repositoryLookUpSecond, _repositoryLookUpSecond.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099950), String.Empty, False, 14)
-            GetDataGrid().RepositoryItems.Add(_repositoryLookUpSecond)
-            GetDataView().Columns(CallerVerifier.GetString2(-1143998369)).ColumnEdit = _repositoryLookUpSecond
+            DataGrid.RepositoryItems.Add(_repositoryLookUpSecond)
+            DataView.Columns(CallerVerifier.GetString2(-1143998369)).ColumnEdit = _repositoryLookUpSecond
 
         Catch ex As Exception
             ' One exception ends the method, so every block after the failing one is skipped and

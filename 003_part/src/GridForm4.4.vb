@@ -21,7 +21,7 @@ Partial Public NotInheritable Class GridForm4
 
             ' _pendingChanges is the same list that CollectAndDeleteSelectedRows fills, so
             ' deletions made since the last load are passed to this save.
-            If GridHelper.SaveModifiedGridRows(Me, GetDataView(), _recordKey, _cacheFilePath, _initialFocusValue, _filter, _keyColumns, _lookupValues, _pendingChanges, Nothing, Nothing, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, DataView, _recordKey, _cacheFilePath, _initialFocusValue, _filter, _keyColumns, _lookupValues, _pendingChanges, Nothing, Nothing, False) Then
 
                 If _autoSave Then
 
@@ -53,43 +53,43 @@ Partial Public NotInheritable Class GridForm4
             End If
 
             If e.Column.Name = CallerVerifier.GetString2(-1143129676) Then
-                If Not AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(e.RowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144232159)))) Then
+                If Not AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(e.RowHandle, DataView.Columns(CallerVerifier.GetString2(-1144232159)))) Then
 
-                    Dim wh1 As Integer = CInt(GetDataView().GetRowCellValue(e.RowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144232159))))
+                    Dim wh1 As Integer = CInt(DataView.GetRowCellValue(e.RowHandle, DataView.Columns(CallerVerifier.GetString2(-1144232159))))
                     IsModified = True
                     Dim intQTy As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144198129) & wh1 & CallerVerifier.GetString2(-1144253922))
                     ' The second query is keyed by the result of the first, so both scalars are
                     ' fetched before either cell is written.
                     Dim sum As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144198026) & intQTy.ToString() & CallerVerifier.GetString2(-1144253922))
-                    GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144232081)), intQTy)
-                    GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144231981)), sum)
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144232081)), intQTy)
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144231981)), sum)
                     ' This clears the flag even if no nested event consumed it, so a later user
                     ' edit is never skipped.
                     IsModified = False
                 Else
                     ' No flag is set here, so the event from this clearing write runs through the
                     ' column checks like a user edit.
-                    GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144232081)), DBNull.Value)
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144232081)), DBNull.Value)
                 End If
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1143129701) Then
-                If Not AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(e.RowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144232081)))) Then
+                If Not AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(e.RowHandle, DataView.Columns(CallerVerifier.GetString2(-1144232081)))) Then
 
-                    Dim intQTy As Integer = CInt(GetDataView().GetRowCellValue(e.RowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144232081))))
+                    Dim intQTy As Integer = CInt(DataView.GetRowCellValue(e.RowHandle, DataView.Columns(CallerVerifier.GetString2(-1144232081))))
                     IsModified = True
                     Dim sum As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144198026) & intQTy.ToString() & CallerVerifier.GetString2(-1144253922))
-                    GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144231981)), sum)
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144231981)), sum)
                     IsModified = False
                 Else
                     ' The flag is set so the event from clearing the cell is swallowed.
                     IsModified = True
-                    GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144231981)), DBNull.Value)
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144231981)), DBNull.Value)
                     IsModified = False
                 End If
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1143129750) Then
-                If Not AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(e.RowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144231981)))) Then
-                    Dim intQuantity = CInt(GetDataView().GetRowCellValue(e.RowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144231981))))
+                If Not AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(e.RowHandle, DataView.Columns(CallerVerifier.GetString2(-1144231981)))) Then
+                    Dim intQuantity = CInt(DataView.GetRowCellValue(e.RowHandle, DataView.Columns(CallerVerifier.GetString2(-1144231981))))
 
                 End If
 
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class GridForm4
             ' box all abort.
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
-            GridHelper.CollectAndDeleteSelectedRows(GetDataView(), _pendingChanges, _initialFocusValue)
+            GridHelper.CollectAndDeleteSelectedRows(DataView, _pendingChanges, _initialFocusValue)
         End If
     End Sub
 
@@ -153,25 +153,25 @@ Partial Public NotInheritable Class GridForm4
 
     Private Sub AddRow(sender As Object, e As EventArgs)
 
-        GetDataView().AddNewRow()
+        DataView.AddNewRow()
 
     End Sub
 
     Private Sub SelectAllRows(sender As Object, e As EventArgs)
 
-        GetDataView().SelectAll()
+        DataView.SelectAll()
 
     End Sub
 
     Private Sub ClearSelection6(sender As Object, e As EventArgs)
 
-        GetDataView().ClearSelection()
+        DataView.ClearSelection()
 
     End Sub
 
     Private Sub AddNewRowFromMenu(sender As Object, e As ItemClickEventArgs)
 
-        GetDataView().AddNewRow()
+        DataView.AddNewRow()
 
     End Sub
 
@@ -183,24 +183,24 @@ Partial Public NotInheritable Class GridForm4
     Private Sub InitializeNewRow(sender As Object, e As InitNewRowEventArgs)
         Try
 
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234504)), 0.0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144034262)), True)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234641)), False)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235991)), False)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235068)), 0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144123356)), 1.0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234964)), 1.0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144236765)), Today.Date)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234881)), 0.0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234869)), 0.0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234812)), 0.0)
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144231770)), 0.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234504)), 0.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144034262)), True)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234641)), False)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235991)), False)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235068)), 0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144123356)), 1.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234964)), 1.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144236765)), Today.Date)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234881)), 0.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234869)), 0.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234812)), 0.0)
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144231770)), 0.0)
 
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234482)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234482), DBNull.Value))
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234065)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234065), DBNull.Value))
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144250294)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144250294), DBNull.Value))
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234168)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234168), DBNull.Value))
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144234385)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234385), DBNull.Value))
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234482)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234482), DBNull.Value))
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234065)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234065), DBNull.Value))
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144250294)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144250294), DBNull.Value))
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234168)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234168), DBNull.Value))
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234385)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234385), DBNull.Value))
 
         Catch
         End Try
@@ -247,13 +247,13 @@ Partial Public NotInheritable Class GridForm4
             ' The picker starts from the cell's current path when there is one, otherwise from an
             ' empty string.
             Dim imagePath As String = String.Empty
-            If Not AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235139)))) Then
+            If Not AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235139)))) Then
                 ' This assignment relies on implicit conversion of the cell value to String.
-                imagePath = GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235139)))
+                imagePath = DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235139)))
 
             End If
 
-            GetDataView().SetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235139)), AppHelper.BrowseForExistingFile(imagePath, False, DatabaseHelper.DocumentFolder))
+            DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235139)), AppHelper.BrowseForExistingFile(imagePath, False, DatabaseHelper.DocumentFolder))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
@@ -268,8 +268,8 @@ Partial Public NotInheritable Class GridForm4
 
             ' Process.Start hands the stored path to the shell, which opens it with the program
             ' associated with that file type.
-            If Not AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235139)))) Then
-                Call Process.Start(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144235139))))
+            If Not AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235139)))) Then
+                Call Process.Start(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144235139))))
             End If
 
         Catch ex As Exception
@@ -280,12 +280,12 @@ Partial Public NotInheritable Class GridForm4
     Private Sub OpenHistoryForm(sender As Object, e As EventArgs)
         Try
 
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             ' A new window is created only when ActivateOwnedForm returns False.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208805)) Then
-                Dim frm As New RecordGridForm27(CallerVerifier.GetString2(-1144101327), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+                Dim frm As New RecordGridForm27(CallerVerifier.GetString2(-1144101327), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
                 ' An owned form stays above this form and is minimized and closed with it.
                 Me.AddOwnedForm(frm)
                 frm.Show()
@@ -298,13 +298,13 @@ Partial Public NotInheritable Class GridForm4
     Private Sub OpenSummaryForm(sender As Object, e As EventArgs)
         Try
 
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             ' This uses the same launch pattern as OpenHistoryForm, with a different window name
             ' and form class.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208847)) Then
-                Dim frm As New RecordGridForm42(CallerVerifier.GetString2(-1144101327), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+                Dim frm As New RecordGridForm42(CallerVerifier.GetString2(-1144101327), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -316,12 +316,12 @@ Partial Public NotInheritable Class GridForm4
     Private Sub OpenDetailForm(sender As Object, e As EventArgs)
         Try
 
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             ' F3 reaches this method through OnFunctionKeyDown.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208720)) Then
-                Dim frm As New RecordEditForm11(CallerVerifier.GetString2(-1144101327), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+                Dim frm As New RecordEditForm11(CallerVerifier.GetString2(-1144101327), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -333,11 +333,11 @@ Partial Public NotInheritable Class GridForm4
     Private Sub OpenAttachmentForm(sender As Object, e As EventArgs)
         Try
 
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208788)) Then
-                Dim frm As New RecordGridForm53(CallerVerifier.GetString2(-1144101327), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+                Dim frm As New RecordGridForm53(CallerVerifier.GetString2(-1144101327), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If

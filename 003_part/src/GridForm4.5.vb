@@ -5,14 +5,14 @@ Partial Public NotInheritable Class GridForm4
         Try
             ' The key column is checked before anything else because CInt below cannot convert an
             ' empty cell. With no value the user gets an error box and no form opens.
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Return
             End If
             ' When this returns True, no second copy of the form is created for this owner.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208407)) Then Return
-            Dim frm As New ProductImageForm(CallerVerifier.GetString2(-1144208395), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+            Dim frm As New ProductImageForm(CallerVerifier.GetString2(-1144208395), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
 
             ' Owning the form before Show keeps it above this window and minimizes and closes it
             ' along with this window.
@@ -26,14 +26,14 @@ Partial Public NotInheritable Class GridForm4
     End Sub
     Private Sub OpenViewerForm(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Return
             End If
             ' As in OpenRecordForm, a True result means no new form is built.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208470)) Then Return
-            Dim frm As New ProductSpecialForm(CallerVerifier.GetString2(-1144208458), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+            Dim frm As New ProductSpecialForm(CallerVerifier.GetString2(-1144208458), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
 
             AddOwnedForm(frm)
             frm.Show()
@@ -44,14 +44,14 @@ Partial Public NotInheritable Class GridForm4
 
     Private Sub OpenPreviewForm(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Return
             End If
             ' As in OpenRecordForm, a True result means no new form is built.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208535)) Then Return
-            Dim frm As New ProductDiscountForm(CallerVerifier.GetString2(-1144208524), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+            Dim frm As New ProductDiscountForm(CallerVerifier.GetString2(-1144208524), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
 
             AddOwnedForm(frm)
             frm.Show()
@@ -61,14 +61,14 @@ Partial Public NotInheritable Class GridForm4
     End Sub
     Private Sub OpenHistoryForm2(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If AppHelper.IsNullOrEmptyValue(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
+            If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Return
             End If
             ' As in OpenRecordForm, a True result means no new form is built.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208594)) Then Return
-            Dim frm As New RewardGridForm(CallerVerifier.GetString2(-1144208630), CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, GetDataView().Columns(CallerVerifier.GetString2(-1144101327)))))
+            Dim frm As New RewardGridForm(CallerVerifier.GetString2(-1144208630), CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144249907)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))))
 
             AddOwnedForm(frm)
             frm.Show()
@@ -86,19 +86,19 @@ Partial Public NotInheritable Class GridForm4
         Try
             ' GetDataRow gives Nothing when the focused handle is not a data row, such as a group
             ' row. Reading drv then throws, the empty Catch ends the call, and no dialog appears.
-            Dim drv As DataRow = GetDataView().GetDataRow(GetDataView().FocusedRowHandle)
-            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(drv(CallerVerifier.GetString2(-1144101327))), GetDataGrid(), String.Empty, Nothing, False, Nothing, GetDataView(), Nothing, Nothing)
+            Dim drv As DataRow = DataView.GetDataRow(DataView.FocusedRowHandle)
+            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(drv(CallerVerifier.GetString2(-1144101327))), DataGrid, String.Empty, Nothing, False, Nothing, DataView, Nothing, Nothing)
         Catch
         End Try
     End Sub
     Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' The group panel follows the check item, so both stay in step on every click.
-        GetDataView().OptionsView.ShowGroupPanel = GetAutoCheckItem().Checked
+        DataView.OptionsView.ShowGroupPanel = GetAutoCheckItem().Checked
     End Sub
     Private Sub ShowColumnFilterEditor(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' Columns(1) is picked by position in the view's column collection. Adding or removing a
         ' column ahead of it changes which column the editor opens on.
-        GetDataView().ShowFilterEditor(GetDataView().Columns(1))
+        DataView.ShowFilterEditor(DataView.Columns(1))
     End Sub
     Private Sub HandleRefreshItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
 
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class GridForm4
             ' GetDirectoryName drops the file name, so the folder opens rather than the file. A
             ' DBNull path cell makes CStr throw, and the empty Catch then ends the call with no
             ' message.
-            System.Diagnostics.Process.Start(CallerVerifier.GetString2(-1144131564), (String.Format(CallerVerifier.GetString2(-1144131079), System.IO.Path.GetDirectoryName(CStr(GetDataView().GetRowCellValue(GetDataView().FocusedRowHandle, CallerVerifier.GetString2(-1144235139)))))))
+            System.Diagnostics.Process.Start(CallerVerifier.GetString2(-1144131564), (String.Format(CallerVerifier.GetString2(-1144131079), System.IO.Path.GetDirectoryName(CStr(DataView.GetRowCellValue(DataView.FocusedRowHandle, CallerVerifier.GetString2(-1144235139)))))))
 
         Catch : End Try
     End Sub

@@ -58,11 +58,11 @@ Partial Class GridForm4
         Dim ToolTipSeparatorItem4 As DevExpress.Utils.ToolTipSeparatorItem = New DevExpress.Utils.ToolTipSeparatorItem()
         Dim ToolTipTitleItem16 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GridForm4))
-        Me.SetBarManager(New DevExpress.XtraBars.BarManager(Me.components))
+        Me.BarManager = New DevExpress.XtraBars.BarManager(Me.components)
         Me.SetMainBar(New DevExpress.XtraBars.Bar())
         Me.SetPrintButton(New DevExpress.XtraBars.BarButtonItem())
-        Me.SetFilterCheckItem(New DevExpress.XtraBars.BarCheckItem())
-        Me.SetGroupCheckItem(New DevExpress.XtraBars.BarCheckItem())
+        Me.FilterCheckItem = New DevExpress.XtraBars.BarCheckItem()
+        Me.GroupCheckItem = New DevExpress.XtraBars.BarCheckItem()
         Me.SetAddButton(New DevExpress.XtraBars.BarButtonItem())
         Me.SetAutoCheckItem(New DevExpress.XtraBars.BarCheckItem())
         Me.SetMenuSubItem(New DevExpress.XtraBars.BarSubItem())
@@ -94,7 +94,7 @@ Partial Class GridForm4
         Me.SetStatusStatic(New DevExpress.XtraBars.BarStaticItem())
         Me.SetCountStatic(New DevExpress.XtraBars.BarStaticItem())
         Me.SetTimeStatic(New DevExpress.XtraBars.BarStaticItem())
-        Me.SetDataGrid(New DevExpress.XtraGrid.GridControl())
+        Me.DataGrid = New DevExpress.XtraGrid.GridControl()
         Me.SetGridMenu(New System.Windows.Forms.ContextMenuStrip(Me.components))
         Me.SetEditMenuItem(New System.Windows.Forms.ToolStripMenuItem())
         Me.SetCloseMenuItem(New System.Windows.Forms.ToolStripMenuItem())
@@ -116,27 +116,27 @@ Partial Class GridForm4
         Me.SetResetMenuItem(New System.Windows.Forms.ToolStripMenuItem())
         Me.SetShowMenuItem(New System.Windows.Forms.ToolStripMenuItem())
         Me.SetFooterMenuItem(New System.Windows.Forms.ToolStripMenuItem())
-        Me.SetDataView(New DevExpress.XtraGrid.Views.Grid.GridView())
-        CType(Me.GetBarManager(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetDataGrid(), System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.DataView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        CType(Me.BarManager, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GetGridMenu().SuspendLayout()
-        CType(Me.GetDataView(), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        Me.GetBarManager().Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.GetMainBar(), Me.GetSecondBar()})
-        Me.GetBarManager().DockControls.Add(Me.GetTopDock())
-        Me.GetBarManager().DockControls.Add(Me.GetBottomDock())
-        Me.GetBarManager().DockControls.Add(Me.GetLeftDock())
-        Me.GetBarManager().DockControls.Add(Me.GetRightDock())
-        Me.GetBarManager().Form = Me
-        Me.GetBarManager().Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.GetViewCheckItem(), Me.GetNewButton(), Me.GetFilterCheckItem(), Me.GetSaveButton(), Me.GetPrintButton(), Me.GetGroupCheckItem(), Me.GetInfoStatic(), Me.GetExportButton(), Me.GetRefreshButton(), Me.GetPasteButton(), Me.GetSortButton(), Me.GetAutoCheckItem(), Me.GetAddButton(), Me.GetMenuSubItem(), Me.GetSortAscButton(), Me.GetSortDescButton(), Me.GetUnsortButton(), Me.GetCloseButton(), Me.GetHelpButton(), Me.GetPreviewButton(), Me.GetEditItem(), Me.GetDeleteItem(), Me.GetRefreshItem(), Me.GetExportItem(), Me.GetPrintItem(), Me.GetFilterButton()})
-        Me.GetBarManager().MainMenu = Me.GetMainBar()
-        Me.GetBarManager().MaxItemId = 33
-        Me.GetBarManager().StatusBar = Me.GetSecondBar()
+        Me.BarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.GetMainBar(), Me.GetSecondBar()})
+        Me.BarManager.DockControls.Add(Me.GetTopDock())
+        Me.BarManager.DockControls.Add(Me.GetBottomDock())
+        Me.BarManager.DockControls.Add(Me.GetLeftDock())
+        Me.BarManager.DockControls.Add(Me.GetRightDock())
+        Me.BarManager.Form = Me
+        Me.BarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.GetViewCheckItem(), Me.GetNewButton(), Me.FilterCheckItem, Me.GetSaveButton(), Me.GetPrintButton(), Me.GroupCheckItem, Me.GetInfoStatic(), Me.GetExportButton(), Me.GetRefreshButton(), Me.GetPasteButton(), Me.GetSortButton(), Me.GetAutoCheckItem(), Me.GetAddButton(), Me.GetMenuSubItem(), Me.GetSortAscButton(), Me.GetSortDescButton(), Me.GetUnsortButton(), Me.GetCloseButton(), Me.GetHelpButton(), Me.GetPreviewButton(), Me.GetEditItem(), Me.GetDeleteItem(), Me.GetRefreshItem(), Me.GetExportItem(), Me.GetPrintItem(), Me.GetFilterButton()})
+        Me.BarManager.MainMenu = Me.GetMainBar()
+        Me.BarManager.MaxItemId = 33
+        Me.BarManager.StatusBar = Me.GetSecondBar()
         Me.GetMainBar().BarName = CallerVerifier.GetString2(-1144025303)
         Me.GetMainBar().DockCol = 0
         Me.GetMainBar().DockRow = 0
         Me.GetMainBar().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.GetMainBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.GetPrintButton()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetFilterCheckItem()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetGroupCheckItem()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetAddButton()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetAutoCheckItem()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetMenuSubItem()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetRefreshButton()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetInfoStatic())})
+        Me.GetMainBar().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.GetPrintButton()), New DevExpress.XtraBars.LinkPersistInfo(Me.FilterCheckItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GroupCheckItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetAddButton()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetAutoCheckItem()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetMenuSubItem()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetRefreshButton()), New DevExpress.XtraBars.LinkPersistInfo(Me.GetInfoStatic())})
         Me.GetMainBar().OptionsBar.AllowQuickCustomization = False
         Me.GetMainBar().OptionsBar.DrawDragBorder = False
         Me.GetMainBar().OptionsBar.MultiLine = True
@@ -147,17 +147,17 @@ Partial Class GridForm4
         Me.GetPrintButton().ImageOptions.Image = ImageResources.GetBitmap083()
         Me.GetPrintButton().Name = CallerVerifier.GetString2(-1144202443)
         Me.GetPrintButton().PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionInMenu
-        Me.GetFilterCheckItem().AllowRightClickInMenu = False
-        Me.GetFilterCheckItem().Caption = CallerVerifier.GetString2(-1144202466)
-        Me.GetFilterCheckItem().Id = 5
-        Me.GetFilterCheckItem().ImageOptions.Image = ImageResources.BitmapResource058()
-        Me.GetFilterCheckItem().Name = CallerVerifier.GetString2(-1144202011)
-        Me.GetFilterCheckItem().PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionInMenu
-        Me.GetGroupCheckItem().Caption = CallerVerifier.GetString2(-1144202038)
-        Me.GetGroupCheckItem().Id = 8
-        Me.GetGroupCheckItem().ImageOptions.Image = ImageResources.BitmapResource068()
-        Me.GetGroupCheckItem().Name = CallerVerifier.GetString2(-1144202017)
-        Me.GetGroupCheckItem().PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionInMenu
+        Me.FilterCheckItem.AllowRightClickInMenu = False
+        Me.FilterCheckItem.Caption = CallerVerifier.GetString2(-1144202466)
+        Me.FilterCheckItem.Id = 5
+        Me.FilterCheckItem.ImageOptions.Image = ImageResources.BitmapResource058()
+        Me.FilterCheckItem.Name = CallerVerifier.GetString2(-1144202011)
+        Me.FilterCheckItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionInMenu
+        Me.GroupCheckItem.Caption = CallerVerifier.GetString2(-1144202038)
+        Me.GroupCheckItem.Id = 8
+        Me.GroupCheckItem.ImageOptions.Image = ImageResources.BitmapResource068()
+        Me.GroupCheckItem.Name = CallerVerifier.GetString2(-1144202017)
+        Me.GroupCheckItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionInMenu
         Me.GetAddButton().Caption = CallerVerifier.GetString2(-1144292277)
         Me.GetAddButton().Id = 19
         Me.GetAddButton().ImageOptions.Image = ImageResources.BitmapResource074()
@@ -320,22 +320,22 @@ Partial Class GridForm4
         Me.GetTopDock().CausesValidation = False
         Me.GetTopDock().Dock = System.Windows.Forms.DockStyle.Top
         Me.GetTopDock().Location = New System.Drawing.Point(0, 0)
-        Me.GetTopDock().Manager = Me.GetBarManager()
+        Me.GetTopDock().Manager = Me.BarManager
         Me.GetTopDock().Size = New System.Drawing.Size(770, 26)
         Me.GetBottomDock().CausesValidation = False
         Me.GetBottomDock().Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GetBottomDock().Location = New System.Drawing.Point(0, 494)
-        Me.GetBottomDock().Manager = Me.GetBarManager()
+        Me.GetBottomDock().Manager = Me.BarManager
         Me.GetBottomDock().Size = New System.Drawing.Size(770, 26)
         Me.GetLeftDock().CausesValidation = False
         Me.GetLeftDock().Dock = System.Windows.Forms.DockStyle.Left
         Me.GetLeftDock().Location = New System.Drawing.Point(0, 26)
-        Me.GetLeftDock().Manager = Me.GetBarManager()
+        Me.GetLeftDock().Manager = Me.BarManager
         Me.GetLeftDock().Size = New System.Drawing.Size(0, 468)
         Me.GetRightDock().CausesValidation = False
         Me.GetRightDock().Dock = System.Windows.Forms.DockStyle.Right
         Me.GetRightDock().Location = New System.Drawing.Point(770, 26)
-        Me.GetRightDock().Manager = Me.GetBarManager()
+        Me.GetRightDock().Manager = Me.BarManager
         Me.GetRightDock().Size = New System.Drawing.Size(0, 468)
         Me.GetViewCheckItem().Caption = CallerVerifier.GetString2(-1144201643)
         Me.GetViewCheckItem().Id = 1
@@ -399,16 +399,16 @@ Partial Class GridForm4
         SuperToolTip12.Items.Add(ToolTipSeparatorItem4)
         SuperToolTip12.Items.Add(ToolTipTitleItem16)
         Me.GetTimeStatic().SuperTip = SuperToolTip12
-        Me.GetDataGrid().ContextMenuStrip = Me.GetGridMenu()
-        Me.GetDataGrid().Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetDataGrid().EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.GetDataGrid().Location = New System.Drawing.Point(0, 26)
-        Me.GetDataGrid().MainView = Me.GetDataView()
-        Me.GetDataGrid().Name = CallerVerifier.GetString2(-1144058852)
-        Me.GetDataGrid().Size = New System.Drawing.Size(770, 468)
-        Me.GetDataGrid().TabIndex = 4
-        Me.GetDataGrid().UseEmbeddedNavigator = True
-        Me.GetDataGrid().ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetDataView()})
+        Me.DataGrid.ContextMenuStrip = Me.GetGridMenu()
+        Me.DataGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGrid.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.DataGrid.Location = New System.Drawing.Point(0, 26)
+        Me.DataGrid.MainView = Me.DataView
+        Me.DataGrid.Name = CallerVerifier.GetString2(-1144058852)
+        Me.DataGrid.Size = New System.Drawing.Size(770, 468)
+        Me.DataGrid.TabIndex = 4
+        Me.DataGrid.UseEmbeddedNavigator = True
+        Me.DataGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.DataView})
         Me.GetGridMenu().Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetEditMenuItem(), Me.GetCloseMenuItem(), Me.GetOpenMenuItem(), Me.GetFirstSeparator(), Me.GetDetailMenuItem(), Me.GetViewMenuItem(), Me.GetSecondSeparator(), Me.GetGroupByMenuItem(), Me.GetUndoMenuItem(), Me.GetSortMenuItem(), Me.GetQuickFilterMenuItem(), Me.GetThirdSeparator(), Me.GetFilterMenuItem(), Me.GetSummaryMenuItem(), Me.GetGroupMenuItem(), Me.GetColumnsMenuItem(), Me.GetSelectAllMenuItem(), Me.GetResetMenuItem(), Me.GetShowMenuItem(), Me.GetFooterMenuItem()})
         Me.GetGridMenu().Name = CallerVerifier.GetString2(-1144102331)
         Me.GetGridMenu().Size = New System.Drawing.Size(258, 418)
@@ -485,28 +485,28 @@ Partial Class GridForm4
         Me.GetFooterMenuItem().Size = New System.Drawing.Size(257, 22)
         Me.GetFooterMenuItem().Text = CallerVerifier.GetString2(-1144021792)
         Me.GetFooterMenuItem().ToolTipText = CallerVerifier.GetString2(-1144021801)
-        Me.GetDataView().Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold)
-        Me.GetDataView().Appearance.HeaderPanel.Options.UseFont = True
-        Me.GetDataView().Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GetDataView().Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GetDataView().Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GetDataView().ColumnPanelRowHeight = 45
-        Me.GetDataView().GridControl = Me.GetDataGrid()
-        Me.GetDataView().HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
-        Me.GetDataView().Name = CallerVerifier.GetString2(-1144057057)
-        Me.GetDataView().OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetDataView().OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
-        Me.GetDataView().OptionsFind.FindMode = DevExpress.XtraEditors.FindMode.Always
-        Me.GetDataView().OptionsSelection.MultiSelect = True
-        Me.GetDataView().OptionsView.ColumnAutoWidth = False
-        Me.GetDataView().OptionsView.EnableAppearanceEvenRow = True
-        Me.GetDataView().OptionsView.EnableAppearanceOddRow = True
-        Me.GetDataView().OptionsView.RowAutoHeight = True
-        Me.GetDataView().OptionsView.ShowGroupPanel = False
+        Me.DataView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold)
+        Me.DataView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.DataView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.DataView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.DataView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.DataView.ColumnPanelRowHeight = 45
+        Me.DataView.GridControl = Me.DataGrid
+        Me.DataView.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
+        Me.DataView.Name = CallerVerifier.GetString2(-1144057057)
+        Me.DataView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.DataView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
+        Me.DataView.OptionsFind.FindMode = DevExpress.XtraEditors.FindMode.Always
+        Me.DataView.OptionsSelection.MultiSelect = True
+        Me.DataView.OptionsView.ColumnAutoWidth = False
+        Me.DataView.OptionsView.EnableAppearanceEvenRow = True
+        Me.DataView.OptionsView.EnableAppearanceOddRow = True
+        Me.DataView.OptionsView.RowAutoHeight = True
+        Me.DataView.OptionsView.ShowGroupPanel = False
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(770, 520)
-        Me.Controls.Add(Me.GetDataGrid())
+        Me.Controls.Add(Me.DataGrid)
         Me.Controls.Add(Me.GetLeftDock())
         Me.Controls.Add(Me.GetRightDock())
         Me.Controls.Add(Me.GetBottomDock())
@@ -516,10 +516,10 @@ Partial Class GridForm4
         Me.Name = CallerVerifier.GetString2(-1143131692)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = CallerVerifier.GetString2(-1143131713)
-        CType(Me.GetBarManager(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetDataGrid(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GetGridMenu().ResumeLayout(False)
-        CType(Me.GetDataView(), System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

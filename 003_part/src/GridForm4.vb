@@ -78,8 +78,8 @@ Partial Public NotInheritable Class GridForm4
         _defaultValue = defaultValue
         ' Set both ways so the argument always overrides whatever visibility the designer gave the
         ' filter toggle; Never hides it from the toolbar and menus alike.
-        If showFilter Then GetFilterCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else GetFilterCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        If showGroup Then GetGroupCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else GetGroupCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        If showFilter Then FilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else FilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        If showGroup Then GroupCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else GroupCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -79,29 +79,29 @@ Partial Public Class MainForm3
     ''' </summary>
     Private Sub UpdateAdvancedVisibility()
         Try
-            GetTextEdit18().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit17().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit16().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit15().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit14().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit24().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit23().Visible = Not FormLauncher.IsEnabled
-            GetFirstTextBox().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit26().Visible = Not FormLauncher.IsEnabled
-            GetSecondTextBox().Visible = Not FormLauncher.IsEnabled
-            GetThirdTextBox().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit19().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit21().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit22().Visible = Not FormLauncher.IsEnabled
-            GetLabelControl19().Visible = Not FormLauncher.IsEnabled
-            GetLabelControl27().Visible = Not FormLauncher.IsEnabled
-            GetLabelControl26().Visible = Not FormLauncher.IsEnabled
-            GetLabelControl28().Visible = Not FormLauncher.IsEnabled
-            GetThirdTextBox().Visible = Not FormLauncher.IsEnabled
-            GetStatusLabel().Visible = Not FormLauncher.IsEnabled
-            GetValueTextBox().Visible = Not FormLauncher.IsEnabled
-            GetLabelControl25().Visible = Not FormLauncher.IsEnabled
-            GetTextEdit20().Visible = Not FormLauncher.IsEnabled
+            TextEdit18.Visible = Not FormLauncher.IsEnabled
+            TextEdit17.Visible = Not FormLauncher.IsEnabled
+            TextEdit16.Visible = Not FormLauncher.IsEnabled
+            TextEdit15.Visible = Not FormLauncher.IsEnabled
+            TextEdit14.Visible = Not FormLauncher.IsEnabled
+            TextEdit24.Visible = Not FormLauncher.IsEnabled
+            TextEdit23.Visible = Not FormLauncher.IsEnabled
+            FirstTextBox.Visible = Not FormLauncher.IsEnabled
+            TextEdit26.Visible = Not FormLauncher.IsEnabled
+            SecondTextBox.Visible = Not FormLauncher.IsEnabled
+            ThirdTextBox.Visible = Not FormLauncher.IsEnabled
+            TextEdit19.Visible = Not FormLauncher.IsEnabled
+            TextEdit21.Visible = Not FormLauncher.IsEnabled
+            TextEdit22.Visible = Not FormLauncher.IsEnabled
+            LabelControl19.Visible = Not FormLauncher.IsEnabled
+            LabelControl27.Visible = Not FormLauncher.IsEnabled
+            LabelControl26.Visible = Not FormLauncher.IsEnabled
+            LabelControl28.Visible = Not FormLauncher.IsEnabled
+            ThirdTextBox.Visible = Not FormLauncher.IsEnabled
+            StatusLabel.Visible = Not FormLauncher.IsEnabled
+            ValueTextBox.Visible = Not FormLauncher.IsEnabled
+            LabelControl25.Visible = Not FormLauncher.IsEnabled
+            TextEdit20.Visible = Not FormLauncher.IsEnabled
 
         Catch
 
@@ -112,7 +112,7 @@ Partial Public Class MainForm3
 
         ' The translated text is used as a format pattern with the lookup text as argument 0. A
         ' stray brace in the translation makes String.Format throw, and nothing here catches it.
-        GetMemoEdit1().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144333777)), GetLookUpEdit1().Text)
+        MemoEdit1.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144333777)), LookUpEdit1.Text)
 
     End Sub
 
@@ -132,41 +132,41 @@ Partial Public Class MainForm3
     ''' hints share.
     ''' </summary>
     Private Sub ShowHint1(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl24().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl24.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint2(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl23().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl23.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint3(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl22().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl22.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint4(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl21().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl21.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint5(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl20().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl20.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint6(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl29().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl29.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint7(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl30().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl30.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
     Private Sub ShowHint8(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetFirstLabel().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(FirstLabel.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint9(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetLabelControl31().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(LabelControl31.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub ShowHint10(sender As Object, e As System.EventArgs)
-        XtraMessageBox.Show(GetSecondLabel().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        XtraMessageBox.Show(SecondLabel.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 End Class

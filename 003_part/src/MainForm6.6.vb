@@ -63,8 +63,8 @@ Partial Public NotInheritable Class AppHost
         ' An exception leaves the captions as they were. If the date call fails, the time caption
         ' is not updated either.
         Try
-            GetBarStatic11().Caption = AppHelper.GetTodayShortDate()
-            GetBarStatic12().Caption = AppHelper.GetTimeOfDayText()
+            BarStatic11.Caption = AppHelper.GetTodayShortDate()
+            BarStatic12.Caption = AppHelper.GetTimeOfDayText()
         Catch ex As Exception
 
         End Try

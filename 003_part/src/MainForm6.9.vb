@@ -409,13 +409,13 @@ Partial Public NotInheritable Class AppHost
                     ' Rows whose column 0 is empty or only whitespace are skipped, so no unnamed
                     ' submenu is created.
                     If dR.Item(0).ToString.Trim.Length > 0 Then
-                        Dim bsi As New BarSubItem(GetBarManager1(), dR.Item(0).ToString.ToUpper)
+                        Dim bsi As New BarSubItem(BarManager1, dR.Item(0).ToString.ToUpper)
                         ' The submenu name is this prefix plus the upper-cased column 0 value. The
                         ' lookup in the second pass rebuilds the same prefix plus upper-cased
                         ' text, so the two must stay in step. Group values that differ only in
                         ' letter case end up under the same name.
                         bsi.Name = CallerVerifier.GetString2(-1144194661) & dR.Item(0).ToString.ToUpper
-                        GetBarManager1().Items.Add(bsi)
+                        BarManager1.Items.Add(bsi)
                         ToolbarSubItem10().ItemLinks.Add(bsi)
                         bsi.PaintStyle = BarItemPaintStyle.CaptionInMenu
                         bsi.Glyph = ImageResources.BitmapResource079()
@@ -429,15 +429,15 @@ Partial Public NotInheritable Class AppHost
             If dR.HasRows Then
                 While dR.Read
                     ' The caption is this prefix followed by column 0 of the row.
-                    Dim bbi As New BarButtonItem(GetBarManager1(), CallerVerifier.GetString2(-1144194814) & dR.Item(0))
-                    GetBarManager1().Items.Add(bbi)
+                    Dim bbi As New BarButtonItem(BarManager1, CallerVerifier.GetString2(-1144194814) & dR.Item(0))
+                    BarManager1.Items.Add(bbi)
                     Dim bsi As BarSubItem
                     ' An empty column 2 puts the button straight under the root submenu. Any other
                     ' value must name a group created by the first pass.
                     If dR.Item(2).ToString.Length = 0 Then
                         bsi = ToolbarSubItem10()
                     Else
-                        bsi = CType(GetBarManager1().Items(CallerVerifier.GetString2(-1144194661) & dR.Item(2).ToString.ToUpper), BarSubItem)
+                        bsi = CType(BarManager1.Items(CallerVerifier.GetString2(-1144194661) & dR.Item(2).ToString.ToUpper), BarSubItem)
                     End If
                     bsi.ItemLinks.Add(bbi)
                     bbi.PaintStyle = BarItemPaintStyle.CaptionInMenu

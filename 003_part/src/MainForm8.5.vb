@@ -30,36 +30,36 @@ Partial Public NotInheritable Class MainForm8
             ' Each lookup's query text is built into its Tag, then read back by the bind call on
             ' the next line. The Tag must always be set before binding. The translated pieces are
             ' joined between fixed pieces, so their order matters.
-            GetCustomerLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354937)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354950)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354977)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetCustomerLookUp(), CStr(GetCustomerLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetRegionLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360587)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360620)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144858643)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetRegionLookUp(), CStr(GetRegionLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetCategoryLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143355106)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354663)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354746)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetCategoryLookUp(), CStr(GetCategoryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetProductLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354801)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354844)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354857)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetProductLookUp(), CStr(GetProductLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            CustomerLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354937)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354950)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354977)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(CustomerLookUp, CStr(CustomerLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            RegionLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360587)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360620)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144858643)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(RegionLookUp, CStr(RegionLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            CategoryLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143355106)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354663)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354746)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(CategoryLookUp, CStr(CategoryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            ProductLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354801)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354844)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354857)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(ProductLookUp, CStr(ProductLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            GetStateLookUp().Tag = CallerVerifier.GetString2(-1143367437) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
-            GridHelper.BindLookUpFromFile(GetStateLookUp(), CStr(GetStateLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
-            GetCountryLookUp().Tag = CallerVerifier.GetString2(-1143367558) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
-            GridHelper.BindLookUpFromFile(GetCountryLookUp(), CStr(GetCountryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
+            StateLookUp.Tag = CallerVerifier.GetString2(-1143367437) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
+            GridHelper.BindLookUpFromFile(StateLookUp, CStr(StateLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
+            CountryLookUp.Tag = CallerVerifier.GetString2(-1143367558) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
+            GridHelper.BindLookUpFromFile(CountryLookUp, CStr(CountryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
 
-            GetStatusLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199940)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232838)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367247)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetStatusLookUp(), CStr(GetStatusLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            StatusLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199940)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232838)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367247)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(StatusLookUp, CStr(StatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetSortLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetSortLookUp(), CStr(GetSortLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            SortLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(SortLookUp, CStr(SortLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
             ' Built from exactly the same pieces as the sort list, so both lookups show the same
             ' rows.
-            GetLanguageLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLanguageLookUp(), CStr(GetLanguageLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetChannelLookUp().Tag = CallerVerifier.GetString2(-1143354309) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144399821), String.Empty, False) & CallerVerifier.GetString2(-1143353982)
-            GridHelper.BindLookUpFromFile(GetChannelLookUp(), CStr(GetChannelLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
-            GetTimeZoneLookUp().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367266)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367309)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367340)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetTimeZoneLookUp(), CStr(GetTimeZoneLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            LanguageLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LanguageLookUp, CStr(LanguageLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            ChannelLookUp.Tag = CallerVerifier.GetString2(-1143354309) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144399821), String.Empty, False) & CallerVerifier.GetString2(-1143353982)
+            GridHelper.BindLookUpFromFile(ChannelLookUp, CStr(ChannelLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
+            TimeZoneLookUp.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367266)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367309)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367340)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(TimeZoneLookUp, CStr(TimeZoneLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetProductSearch().Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(GetProductSearch(), GetProductSearch().Properties.View, CStr(GetProductSearch().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            ProductSearch.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(ProductSearch, ProductSearch.Properties.View, CStr(ProductSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
 
             ' Printer names are fetched once and the same list is shared by all eight printer
             ' combos.
@@ -110,8 +110,8 @@ Partial Public NotInheritable Class MainForm8
 
             GetSummaryLookUp().Tag = CallerVerifier.GetString2(-1143365955)
             GridHelper.BindLookUpFromFile(GetSummaryLookUp(), CStr(GetSummaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetDateLookup().Tag = CallerVerifier.GetString2(-1144900295) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1143365661)
-            GridHelper.BindLookUpFromFile(GetDateLookup(), CStr(GetDateLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
+            dateLookup.Tag = CallerVerifier.GetString2(-1144900295) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1143365661)
+            GridHelper.BindLookUpFromFile(dateLookup, CStr(dateLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
 
             ' Items are appended, not replaced. Calling this method twice would list each unit
             ' twice.
@@ -130,60 +130,60 @@ Partial Public NotInheritable Class MainForm8
         ' A single Try covers the whole reset. An exception part way leaves the later controls
         ' with their old values.
         Try
-            GetSearchTextBox().EditValue = String.Empty
+            SearchTextBox.EditValue = String.Empty
 
             ' Kept at 0 rather than DBNull because LoadView's Finally reads these with CInt.
             ' Customer and region must stay numeric.
-            GetCustomerLookUp().EditValue = 0
-            GetRegionLookUp().EditValue = 0
-            GetCategoryLookUp().EditValue = 0
-            GetProductLookUp().EditValue = 0
+            CustomerLookUp.EditValue = 0
+            RegionLookUp.EditValue = 0
+            CategoryLookUp.EditValue = 0
+            ProductLookUp.EditValue = 0
 
             ' DBNull leaves these lookups with no row chosen, unlike the 0 used for the numeric
             ' lookups above.
-            GetStateLookUp().EditValue = DBNull.Value
-            GetCountryLookUp().EditValue = DBNull.Value
+            StateLookUp.EditValue = DBNull.Value
+            CountryLookUp.EditValue = DBNull.Value
 
-            GetEmailTextBox().EditValue = 0
+            EmailTextBox.EditValue = 0
 
             GetActiveCheck1().EditValue = True
             GetActiveCheck2().EditValue = False
 
             ' Status defaults to the row keyed 1, not 0 as the other lookups do.
-            GetStatusLookUp().EditValue = 1
+            StatusLookUp.EditValue = 1
 
-            GetSortLookUp().EditValue = 0
-            GetLanguageLookUp().EditValue = 0
+            SortLookUp.EditValue = 0
+            LanguageLookUp.EditValue = 0
 
-            GetProductSearch().EditValue = DBNull.Value
+            ProductSearch.EditValue = DBNull.Value
 
-            GetChannelLookUp().EditValue = DBNull.Value
+            ChannelLookUp.EditValue = DBNull.Value
             GetLookUpEdit59().EditValue = DBNull.Value
-            GetTimeZoneLookUp().EditValue = 0
+            TimeZoneLookUp.EditValue = 0
 
             GetMemoEdit51().Text = String.Empty
 
             GetAmountLookUp().EditValue = DBNull.Value
 
             GetCheckEdit03().Checked = False
-            GetConfirmCheck().Checked = False
+            ConfirmCheck.Checked = False
             GetOptionCheck01().Checked = False
 
             GetTextEdit01().Text = String.Empty
 
-            GetCheckEdit11().Checked = False
+            checkEdit11.Checked = False
             GetComboBoxEdit05().EditValue = String.Empty
             GetTextEdit07().EditValue = String.Empty
 
-            GetCheckEdit10().Checked = False
+            checkEdit10.Checked = False
             GetSpinEdit26().EditValue = 1
-            GetTextEdit25().EditValue = String.Empty
+            textEdit25.EditValue = String.Empty
             GetFieldText01().EditValue = String.Empty
-            GetTextEdit21().EditValue = String.Empty
+            textEdit21.EditValue = String.Empty
             GetFieldText02().EditValue = String.Empty
-            GetTextEdit17().EditValue = String.Empty
-            GetTextEdit15().EditValue = String.Empty
-            GetTextEdit13().EditValue = String.Empty
+            textEdit17.EditValue = String.Empty
+            textEdit15.EditValue = String.Empty
+            textEdit13.EditValue = String.Empty
             GetPrinterCombo2().EditValue = String.Empty
             GetPrinterCombo3().EditValue = String.Empty
             GetPrinterCombo4().EditValue = String.Empty
@@ -201,10 +201,10 @@ Partial Public NotInheritable Class MainForm8
 
             GetLookUpEdit33().EditValue = 0
 
-            GetTextEdit37().Text = String.Empty
-            GetTextEdit31().Text = String.Empty
+            textEdit37.Text = String.Empty
+            textEdit31.Text = String.Empty
 
-            GetCheckEdit35().Checked = False
+            checkEdit35.Checked = False
             GetCheckEdit34().Checked = False
 
             GetLookUpEdit55().EditValue = 0
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class MainForm8
 
             ' GetChangedCheck is not reset in this method. The enabled state follows whatever that
             ' box already holds.
-            SetOptionControlsEnabled(GetChangedCheck().Checked)
+            SetOptionControlsEnabled(ChangedCheck.Checked)
 
             GetEndLookUp().EditValue = DBNull.Value
             GetSecondEndLookUp().EditValue = DBNull.Value
@@ -254,10 +254,10 @@ Partial Public NotInheritable Class MainForm8
             GetOptionCheck13().Checked = False
             GetThirdCheck().Checked = False
 
-            GetNameText().EditValue = String.Empty
+            nameText.EditValue = String.Empty
 
             ' Auto starts on, unlike the other check boxes here, which start off.
-            GetAutoCheck().Checked = True
+            autoCheck.Checked = True
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460322) & ex.Message.ToString, 10000)
@@ -298,13 +298,13 @@ Partial Public NotInheritable Class MainForm8
                 ' together if the id is moved or renamed.
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143365685) & _viewId.ToString & CallerVerifier.GetString2(-1144253922)
 
-                GetApplyButton().Caption = CallerVerifier.GetString2(-1143365821) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString & CallerVerifier.GetString2(-1144100262)
+                ApplyButton.Caption = CallerVerifier.GetString2(-1143365821) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString & CallerVerifier.GetString2(-1144100262)
 
                 ' Reads the search box after it has been filled, so the title shows the loaded
                 ' view's name rather than the previous one.
-                Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143365862)) & GetSearchTextBox().Text
+                Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143365862)) & SearchTextBox.Text
 
-                SetOptionControlsEnabled(GetChangedCheck().Checked)
+                SetOptionControlsEnabled(ChangedCheck.Checked)
 
                 ' Called directly with no sender or event args, so the handler must not rely on
                 ' either.
@@ -321,8 +321,8 @@ Partial Public NotInheritable Class MainForm8
             ' CInt accepts Nothing as 0 but throws on DBNull. ResetControlValues sets these two
             ' lookups to 0 for that reason. This block runs outside the inner Catch, so an
             ' exception here reaches the caller instead of the alert.
-            _regionId = CInt(GetRegionLookUp().EditValue)
-            _customerId = CInt(GetCustomerLookUp().EditValue)
+            _regionId = CInt(RegionLookUp.EditValue)
+            _customerId = CInt(CustomerLookUp.EditValue)
 
             RefreshActionVisibility()
         End Try

@@ -40,9 +40,9 @@ Partial Public NotInheritable Class MainForm8
             ' Nothing, the controls keep their current values. Malformed JSON is reported for 10
             ' seconds and leaves the controls unchanged.
             Dim entegrasyon As InvoiceModels.MarkingOptions
-            entegrasyon = JsonConvert.DeserializeObject(Of InvoiceModels.MarkingOptions)(GetCommentMemo().Text)
+            entegrasyon = JsonConvert.DeserializeObject(Of InvoiceModels.MarkingOptions)(commentMemo.Text)
             If Not entegrasyon Is Nothing Then
-                GetActiveCheck().Checked = entegrasyon.AD_IfNotQrCodeNotPrint
+                ActiveCheck.Checked = entegrasyon.AD_IfNotQrCodeNotPrint
                 GetUnitCombo().Text = entegrasyon.Par_InvoiceTypeCode
                 GetPriorityCombo().Text = entegrasyon.singingauthor
                 GetReverseDeliveryCheck().Checked = entegrasyon.reverseDeliveryNote
@@ -58,11 +58,11 @@ Partial Public NotInheritable Class MainForm8
     Private Sub SaveSettingsToJson()
         Try
             Dim entegrasyon As New InvoiceModels.MarkingOptions
-            entegrasyon.AD_IfNotQrCodeNotPrint = GetActiveCheck().Checked
+            entegrasyon.AD_IfNotQrCodeNotPrint = ActiveCheck.Checked
             entegrasyon.Par_InvoiceTypeCode = GetUnitCombo().Text
             entegrasyon.singingauthor = GetPriorityCombo().Text
             entegrasyon.reverseDeliveryNote = GetReverseDeliveryCheck().Checked
-            GetCommentMemo().Text = JsonConvert.SerializeObject(entegrasyon)
+            commentMemo.Text = JsonConvert.SerializeObject(entegrasyon)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143578413) & ex.Message.ToString, 10000)
         End Try
@@ -98,13 +98,13 @@ Partial Public NotInheritable Class MainForm8
     Private Function FirstEmptyFieldIndex() As Byte
 
         Try
-            If GetTextEdit25().Text.Length = 0 Then Return 0
-            If GetTextEdit23().Text.Length = 0 Then Return 1
-            If GetTextEdit21().Text.Length = 0 Then Return 2
-            If GetTextEdit19().Text.Length = 0 Then Return 3
-            If GetTextEdit17().Text.Length = 0 Then Return 4
-            If GetTextEdit15().Text.Length = 0 Then Return 5
-            If GetTextEdit13().Text.Length = 0 Then Return 6
+            If textEdit25.Text.Length = 0 Then Return 0
+            If textEdit23.Text.Length = 0 Then Return 1
+            If textEdit21.Text.Length = 0 Then Return 2
+            If textEdit19.Text.Length = 0 Then Return 3
+            If textEdit17.Text.Length = 0 Then Return 4
+            If textEdit15.Text.Length = 0 Then Return 5
+            If textEdit13.Text.Length = 0 Then Return 6
             Return 7
         Catch
             Return 0
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class MainForm8
     End Function
     Private Function ValidateInput() As Boolean
         Try
-            If Not GridHelper.ValidateLookUpEdit(GetStatusLookUp(), String.Empty, False, True) Then
+            If Not GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, True) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143351808)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                 Return False
             End If
@@ -124,11 +124,11 @@ Partial Public NotInheritable Class MainForm8
             End If
 
 
-            If Not AppHelper.ValidateRequiredTextBox(GetSearchTextBox(), TranslationModule.Translate(CallerVerifier.GetString2(-1143402613))) Then Return False
+            If Not AppHelper.ValidateRequiredTextBox(SearchTextBox, TranslationModule.Translate(CallerVerifier.GetString2(-1143402613))) Then Return False
             If Not __isNewRecord Then
-                If GridHelper.ValidateLookUpEdit(GetStateLookUp(), String.Empty, False, False) Then
+                If GridHelper.ValidateLookUpEdit(StateLookUp, String.Empty, False, False) Then
                     ' An existing record may not point to its own id through this lookup.
-                    If GetStateLookUp().EditValue = __recordId Then
+                    If StateLookUp.EditValue = __recordId Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143577985)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                         Return False
                     End If
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class MainForm8
             End If
             ' The lookup check runs for new records too. The count query against this record runs
             ' only when the record already exists, and any positive count blocks the save.
-            If GridHelper.ValidateLookUpEdit(GetCountryLookUp(), String.Empty, False, True) And Not __isNewRecord Then
+            If GridHelper.ValidateLookUpEdit(CountryLookUp, String.Empty, False, True) And Not __isNewRecord Then
                 Dim sonuc As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143577612) & __recordId.ToString & CallerVerifier.GetString2(-1144100262))
                 If sonuc > 0 Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143577705)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
@@ -149,24 +149,24 @@ Partial Public NotInheritable Class MainForm8
                 If GetCheckEdit03().Checked Then
                     ' When CheckEdit03 is ticked, at least one of CheckEdit10 and CheckEdit11 must
                     ' also be ticked.
-                    If Not GetCheckEdit10().Checked And Not GetCheckEdit11().Checked Then
+                    If Not checkEdit10.Checked And Not checkEdit11.Checked Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143577378)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                         Return False
                     End If
                     ' The spin value may not be more than the count of filled fields in a row. A
                     ' value of 3 with only two filled fields is rejected.
-                    If GetCheckEdit10().Checked And GetSpinEdit26().EditValue > FirstEmptyFieldIndex() Then
+                    If checkEdit10.Checked And GetSpinEdit26().EditValue > FirstEmptyFieldIndex() Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143351472)), GetSpinEdit26().EditValue), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                         Return False
                     End If
-                    If GetCheckEdit11().Checked And GetTextEdit07().Text.Length = 0 Then
+                    If checkEdit11.Checked And GetTextEdit07().Text.Length = 0 Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143351157)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                         Return False
                     End If
                 End If
             Else
-                If Not AppHelper.ValidateRequiredTextBox(GetTextEdit37(), TranslationModule.Translate(CallerVerifier.GetString2(-1143577113))) Then Return False
-                If GetTextEdit31().Text.Length = 0 And GetCheckEdit34().Checked Then
+                If Not AppHelper.ValidateRequiredTextBox(textEdit37, TranslationModule.Translate(CallerVerifier.GetString2(-1143577113))) Then Return False
+                If textEdit31.Text.Length = 0 And GetCheckEdit34().Checked Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143577176)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                     Return False
                 End If
@@ -220,10 +220,10 @@ Partial Public NotInheritable Class MainForm8
                 End If
                 ' These are compared only after the update has been written. The messages warn
                 ' about the change but do not undo it.
-                If __savedRegionValue <> GetRegionLookUp().EditValue Then
+                If __savedRegionValue <> RegionLookUp.EditValue Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143576733)) & CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(CallerVerifier.GetString2(-1143576410)) & CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(CallerVerifier.GetString2(-1143576129)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
                 End If
-                If __savedCustomerValue <> GetCustomerLookUp().EditValue Then
+                If __savedCustomerValue <> CustomerLookUp.EditValue Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143575814)) & CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(CallerVerifier.GetString2(-1143349975)) & CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(CallerVerifier.GetString2(-1143349598)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
                 End If
             End If
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class MainForm8
         Try
             ' Hides the first column of the product search view. If that column does not exist
             ' yet, the error is ignored.
-            GetProductSearch().Properties.View.Columns(0).Visible = False
+            ProductSearch.Properties.View.Columns(0).Visible = False
         Catch
         End Try
     End Sub
@@ -338,8 +338,8 @@ Partial Public NotInheritable Class MainForm8
     ''' </summary>
     Private Sub UpdateDependentControlsEnabled()
         Try
-            GetGroupControl68().Enabled = GetCheckEdit10().Checked
-            GetGroupControl04().Enabled = GetCheckEdit11().Checked
+            GetGroupControl68().Enabled = checkEdit10.Checked
+            GetGroupControl04().Enabled = checkEdit11.Checked
         Catch
         End Try
     End Sub
@@ -351,11 +351,11 @@ Partial Public NotInheritable Class MainForm8
     Private Sub UpdateGroupEnabledState(sender As Object, e As EventArgs)
         Try
             If GetLookUpEdit33().EditValue = 0 Then
-                GetGridGroup().Enabled = True
+                GridGroup.Enabled = True
                 GetGroupControl68().Enabled = True
                 GetGroupControl04().Enabled = True
             Else
-                GetGridGroup().Enabled = False
+                GridGroup.Enabled = False
                 GetGroupControl68().Enabled = False
                 GetGroupControl04().Enabled = False
             End If
@@ -363,10 +363,10 @@ Partial Public NotInheritable Class MainForm8
         End Try
     End Sub
     Private Sub ClearFirstCode(sender As Object, e As EventArgs)
-        GetTextEdit37().Text = AppHelper.BrowseForSaveFileSimple(String.Empty)
+        textEdit37.Text = AppHelper.BrowseForSaveFileSimple(String.Empty)
     End Sub
     Private Sub ClearSecondCode(sender As Object, e As EventArgs)
-        GetTextEdit31().Text = AppHelper.BrowseForSaveFileSimple(String.Empty)
+        textEdit31.Text = AppHelper.BrowseForSaveFileSimple(String.Empty)
     End Sub
     Private Sub OpenFirstEditForm(sender As Object, e As EventArgs)
 
@@ -427,14 +427,14 @@ Partial Public NotInheritable Class MainForm8
         End Try
     End Sub
     Private Sub OnUseOptionChanged(sender As Object, e As EventArgs)
-        SetOptionControlsEnabled(GetChangedCheck().Checked)
+        SetOptionControlsEnabled(ChangedCheck.Checked)
     End Sub
     ''' <summary>
     ''' Both option controls are enabled or disabled together.
     ''' </summary>
     Private Sub SetOptionControlsEnabled(ByVal bul As Boolean)
         GetChangedOptionEdit().Enabled = bul
-        GetReadOnlyCheck().Enabled = bul
+        ReadOnlyCheck.Enabled = bul
     End Sub
     Private Sub ValidateItemChanging(sender As Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs)
 

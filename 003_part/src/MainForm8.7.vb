@@ -57,21 +57,21 @@ Partial Public Class MainForm8
             ' Only mode 4 enables the date lookup. Any other value disables it, and if reading it
             ' throws, the state is left unchanged.
             If GetModeEdit().EditValue = 4 Then
-                GetDateLookup().Enabled = True
+                dateLookup.Enabled = True
             Else
-                GetDateLookup().Enabled = False
+                dateLookup.Enabled = False
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub UpdateCheckBoxText(sender As Object, e As EventArgs)
-        GetAutoCheck().Text = IIf(GetAutoCheck().Checked, CallerVerifier.GetString2(-1144023861), CallerVerifier.GetString2(-1144024232))
+        autoCheck.Text = IIf(autoCheck.Checked, CallerVerifier.GetString2(-1144023861), CallerVerifier.GetString2(-1144024232))
     End Sub
     Private Sub OpenLinkedForm(sender As Object, e As EventArgs)
-        FormLauncher.OpenSelectedItemForm(GetStateLookUp())
+        FormLauncher.OpenSelectedItemForm(StateLookUp)
     End Sub
     Private Sub OpenSecondaryLinkedForm(sender As Object, e As EventArgs)
-        FormLauncher.OpenSelectedItemForm(GetCountryLookUp())
+        FormLauncher.OpenSelectedItemForm(CountryLookUp)
     End Sub
     Private Sub OpenRecordEditor(sender As Object, e As EventArgs)
         Try

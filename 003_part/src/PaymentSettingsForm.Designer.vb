@@ -92,16 +92,16 @@ Partial Public NotInheritable Class PaymentSettingsForm
         SetTextEdit10(New DevExpress.XtraEditors.TextEdit())
         SetSimpleButton5(New DevExpress.XtraEditors.SimpleButton())
         SetTextEdit11(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl11(New DevExpress.XtraEditors.LabelControl())
+        LabelControl11 = New DevExpress.XtraEditors.LabelControl()
         SetXtraTabPage4(New DevExpress.XtraTab.XtraTabPage())
         SetGroupControl4(New DevExpress.XtraEditors.GroupControl())
         SetTextEdit12(New DevExpress.XtraEditors.TextEdit())
         SetTextEdit13(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl12(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl13(New DevExpress.XtraEditors.LabelControl())
+        LabelControl12 = New DevExpress.XtraEditors.LabelControl()
+        LabelControl13 = New DevExpress.XtraEditors.LabelControl()
         SetSimpleButton8(New DevExpress.XtraEditors.SimpleButton())
         SetTextEdit14(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl14(New DevExpress.XtraEditors.LabelControl())
+        LabelControl14 = New DevExpress.XtraEditors.LabelControl()
         SetTextEdit15(New DevExpress.XtraEditors.TextEdit())
         SetGroupControl5(New DevExpress.XtraEditors.GroupControl())
         SetSimpleButton9(New DevExpress.XtraEditors.SimpleButton())
@@ -129,10 +129,10 @@ Partial Public NotInheritable Class PaymentSettingsForm
         SetLabelControl22(New DevExpress.XtraEditors.LabelControl())
         SetSimpleButton12(New DevExpress.XtraEditors.SimpleButton())
         SetSimpleButton13(New DevExpress.XtraEditors.SimpleButton())
-        SetLabelControl23(New DevExpress.XtraEditors.LabelControl())
+        LabelControl23 = New DevExpress.XtraEditors.LabelControl()
         SetSpinEdit3(New DevExpress.XtraEditors.SpinEdit())
         SetTextEdit23(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl24(New DevExpress.XtraEditors.LabelControl())
+        LabelControl24 = New DevExpress.XtraEditors.LabelControl()
         SetLabelControl25(New DevExpress.XtraEditors.LabelControl())
         SetTextEdit24(New DevExpress.XtraEditors.TextEdit())
         SetSimpleButton14(New DevExpress.XtraEditors.SimpleButton())
@@ -143,15 +143,15 @@ Partial Public NotInheritable Class PaymentSettingsForm
         SetTextEdit22(New DevExpress.XtraEditors.TextEdit())
         SetTextEdit26(New DevExpress.XtraEditors.TextEdit())
         SetLabelControl26(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl27(New DevExpress.XtraEditors.LabelControl())
+        LabelControl27 = New DevExpress.XtraEditors.LabelControl()
         SetSimpleButton18(New DevExpress.XtraEditors.SimpleButton())
         SetTextEdit27(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl28(New DevExpress.XtraEditors.LabelControl())
+        LabelControl28 = New DevExpress.XtraEditors.LabelControl()
         SetTextEdit28(New DevExpress.XtraEditors.TextEdit())
         SetGroupControl9(New DevExpress.XtraEditors.GroupControl())
         SetSimpleButton23(New DevExpress.XtraEditors.SimpleButton())
         SetSimpleButton24(New DevExpress.XtraEditors.SimpleButton())
-        SetLabelControl29(New DevExpress.XtraEditors.LabelControl())
+        LabelControl29 = New DevExpress.XtraEditors.LabelControl()
         SetSpinEdit4(New DevExpress.XtraEditors.SpinEdit())
         SetTextEdit29(New DevExpress.XtraEditors.TextEdit())
         SetLabelControl30(New DevExpress.XtraEditors.LabelControl())
@@ -418,7 +418,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetGroupControl3().Controls.Add(GetTextEdit10())
         GetGroupControl3().Controls.Add(GetSimpleButton5())
         GetGroupControl3().Controls.Add(GetTextEdit11())
-        GetGroupControl3().Controls.Add(GetLabelControl11())
+        GetGroupControl3().Controls.Add(LabelControl11)
         GetGroupControl3().Location = New System.Drawing.Point(3, 4)
         GetGroupControl3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         GetGroupControl3().Name = CallerVerifier.GetString2(-1142034506)
@@ -537,13 +537,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetTextEdit11().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
         GetTextEdit11().Size = New System.Drawing.Size(359, 22)
         GetTextEdit11().TabIndex = 1
-        GetLabelControl11().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl11().Location = New System.Drawing.Point(13, 36)
-        GetLabelControl11().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl11().Name = CallerVerifier.GetString2(-1144248522)
-        GetLabelControl11().Size = New System.Drawing.Size(105, 16)
-        GetLabelControl11().TabIndex = 535
-        GetLabelControl11().Text = CallerVerifier.GetString2(-1142034293)
+        LabelControl11.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl11.Location = New System.Drawing.Point(13, 36)
+        LabelControl11.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl11.Name = CallerVerifier.GetString2(-1144248522)
+        LabelControl11.Size = New System.Drawing.Size(105, 16)
+        LabelControl11.TabIndex = 535
+        LabelControl11.Text = CallerVerifier.GetString2(-1142034293)
         GetXtraTabPage4().Controls.Add(GetGroupControl4())
         GetXtraTabPage4().Controls.Add(GetGroupControl5())
         GetXtraTabPage4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -553,11 +553,11 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetGroupControl4().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         GetGroupControl4().Controls.Add(GetTextEdit12())
         GetGroupControl4().Controls.Add(GetTextEdit13())
-        GetGroupControl4().Controls.Add(GetLabelControl12())
-        GetGroupControl4().Controls.Add(GetLabelControl13())
+        GetGroupControl4().Controls.Add(LabelControl12)
+        GetGroupControl4().Controls.Add(LabelControl13)
         GetGroupControl4().Controls.Add(GetSimpleButton8())
         GetGroupControl4().Controls.Add(GetTextEdit14())
-        GetGroupControl4().Controls.Add(GetLabelControl14())
+        GetGroupControl4().Controls.Add(LabelControl14)
         GetGroupControl4().Controls.Add(GetTextEdit15())
         GetGroupControl4().Location = New System.Drawing.Point(3, 175)
         GetGroupControl4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -580,20 +580,20 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetTextEdit13().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
         GetTextEdit13().Size = New System.Drawing.Size(385, 22)
         GetTextEdit13().TabIndex = 19
-        GetLabelControl12().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl12().Location = New System.Drawing.Point(14, 100)
-        GetLabelControl12().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl12().Name = CallerVerifier.GetString2(-1144102510)
-        GetLabelControl12().Size = New System.Drawing.Size(134, 16)
-        GetLabelControl12().TabIndex = 571
-        GetLabelControl12().Text = CallerVerifier.GetString2(-1142035014)
-        GetLabelControl13().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl13().Location = New System.Drawing.Point(14, 36)
-        GetLabelControl13().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl13().Name = CallerVerifier.GetString2(-1144102443)
-        GetLabelControl13().Size = New System.Drawing.Size(141, 16)
-        GetLabelControl13().TabIndex = 566
-        GetLabelControl13().Text = CallerVerifier.GetString2(-1142035095)
+        LabelControl12.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl12.Location = New System.Drawing.Point(14, 100)
+        LabelControl12.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl12.Name = CallerVerifier.GetString2(-1144102510)
+        LabelControl12.Size = New System.Drawing.Size(134, 16)
+        LabelControl12.TabIndex = 571
+        LabelControl12.Text = CallerVerifier.GetString2(-1142035014)
+        LabelControl13.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl13.Location = New System.Drawing.Point(14, 36)
+        LabelControl13.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl13.Name = CallerVerifier.GetString2(-1144102443)
+        LabelControl13.Size = New System.Drawing.Size(141, 16)
+        LabelControl13.TabIndex = 566
+        LabelControl13.Text = CallerVerifier.GetString2(-1142035095)
         GetSimpleButton8().ImageOptions.Image = ImageResources.GetBitmap001()
         GetSimpleButton8().Location = New System.Drawing.Point(562, 32)
         GetSimpleButton8().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -613,13 +613,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetTextEdit14().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
         GetTextEdit14().Size = New System.Drawing.Size(180, 22)
         GetTextEdit14().TabIndex = 25
-        GetLabelControl14().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl14().Location = New System.Drawing.Point(14, 68)
-        GetLabelControl14().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl14().Name = CallerVerifier.GetString2(-1144102857)
-        GetLabelControl14().Size = New System.Drawing.Size(146, 16)
-        GetLabelControl14().TabIndex = 568
-        GetLabelControl14().Text = CallerVerifier.GetString2(-1142034442)
+        LabelControl14.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl14.Location = New System.Drawing.Point(14, 68)
+        LabelControl14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl14.Name = CallerVerifier.GetString2(-1144102857)
+        LabelControl14.Size = New System.Drawing.Size(146, 16)
+        LabelControl14.TabIndex = 568
+        LabelControl14.Text = CallerVerifier.GetString2(-1142034442)
         GetTextEdit15().Location = New System.Drawing.Point(167, 64)
         GetTextEdit15().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         GetTextEdit15().MenuManager = GetBarManager()
@@ -811,10 +811,10 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetGroupControl6().Controls.Add(GetLabelControl22())
         GetGroupControl6().Controls.Add(GetSimpleButton15())
         GetGroupControl6().Controls.Add(GetSimpleButton16())
-        GetGroupControl6().Controls.Add(GetLabelControl23())
+        GetGroupControl6().Controls.Add(LabelControl23)
         GetGroupControl6().Controls.Add(GetSpinEdit3())
         GetGroupControl6().Controls.Add(GetTextEdit37())
-        GetGroupControl6().Controls.Add(GetLabelControl24())
+        GetGroupControl6().Controls.Add(LabelControl24)
         GetGroupControl6().Controls.Add(GetLabelControl25())
         GetGroupControl6().Controls.Add(GetTextEdit38())
         GetGroupControl6().Controls.Add(GetSimpleButton17())
@@ -885,13 +885,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetSimpleButton16().SuperTip = superToolTip11
         GetSimpleButton16().TabIndex = 636
         GetSimpleButton16().Text = CallerVerifier.GetString2(-1142034622)
-        GetLabelControl23().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl23().Location = New System.Drawing.Point(498, 171)
-        GetLabelControl23().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl23().Name = CallerVerifier.GetString2(-1144226547)
-        GetLabelControl23().Size = New System.Drawing.Size(47, 16)
-        GetLabelControl23().TabIndex = 581
-        GetLabelControl23().Text = CallerVerifier.GetString2(-1144503444)
+        LabelControl23.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl23.Location = New System.Drawing.Point(498, 171)
+        LabelControl23.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl23.Name = CallerVerifier.GetString2(-1144226547)
+        LabelControl23.Size = New System.Drawing.Size(47, 16)
+        LabelControl23.TabIndex = 581
+        LabelControl23.Text = CallerVerifier.GetString2(-1144503444)
         GetSpinEdit3().EditValue = New Decimal(New Integer() {140, 0, 0, 0})
         GetSpinEdit3().Location = New System.Drawing.Point(549, 167)
         GetSpinEdit3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -914,13 +914,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetTextEdit37().Properties.PasswordChar = "*"c
         GetTextEdit37().Size = New System.Drawing.Size(440, 22)
         GetTextEdit37().TabIndex = 15
-        GetLabelControl24().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl24().Location = New System.Drawing.Point(13, 138)
-        GetLabelControl24().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl24().Name = CallerVerifier.GetString2(-1144102543)
-        GetLabelControl24().Size = New System.Drawing.Size(47, 16)
-        GetLabelControl24().TabIndex = 537
-        GetLabelControl24().Text = CallerVerifier.GetString2(-1142033465)
+        LabelControl24.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl24.Location = New System.Drawing.Point(13, 138)
+        LabelControl24.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl24.Name = CallerVerifier.GetString2(-1144102543)
+        LabelControl24.Size = New System.Drawing.Size(47, 16)
+        LabelControl24.TabIndex = 537
+        LabelControl24.Text = CallerVerifier.GetString2(-1142033465)
         GetLabelControl25().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         GetLabelControl25().Location = New System.Drawing.Point(13, 170)
         GetLabelControl25().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -968,10 +968,10 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetGroupControl8().Controls.Add(GetTextEdit40())
         GetGroupControl8().Controls.Add(GetTextEdit26())
         GetGroupControl8().Controls.Add(GetLabelControl20())
-        GetGroupControl8().Controls.Add(GetLabelControl27())
+        GetGroupControl8().Controls.Add(LabelControl27)
         GetGroupControl8().Controls.Add(GetSimpleButton18())
         GetGroupControl8().Controls.Add(GetTextEdit41())
-        GetGroupControl8().Controls.Add(GetLabelControl28())
+        GetGroupControl8().Controls.Add(LabelControl28)
         GetGroupControl8().Controls.Add(GetTextEdit42())
         GetGroupControl8().Location = New System.Drawing.Point(6, 182)
         GetGroupControl8().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -1001,13 +1001,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetLabelControl20().Size = New System.Drawing.Size(134, 16)
         GetLabelControl20().TabIndex = 571
         GetLabelControl20().Text = CallerVerifier.GetString2(-1142035014)
-        GetLabelControl27().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl27().Location = New System.Drawing.Point(14, 36)
-        GetLabelControl27().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl27().Name = CallerVerifier.GetString2(-1144232913)
-        GetLabelControl27().Size = New System.Drawing.Size(141, 16)
-        GetLabelControl27().TabIndex = 566
-        GetLabelControl27().Text = CallerVerifier.GetString2(-1142035095)
+        LabelControl27.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl27.Location = New System.Drawing.Point(14, 36)
+        LabelControl27.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl27.Name = CallerVerifier.GetString2(-1144232913)
+        LabelControl27.Size = New System.Drawing.Size(141, 16)
+        LabelControl27.TabIndex = 566
+        LabelControl27.Text = CallerVerifier.GetString2(-1142035095)
         GetSimpleButton18().ImageOptions.Image = ImageResources.GetBitmap001()
         GetSimpleButton18().Location = New System.Drawing.Point(562, 32)
         GetSimpleButton18().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -1027,13 +1027,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetTextEdit41().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
         GetTextEdit41().Size = New System.Drawing.Size(180, 22)
         GetTextEdit41().TabIndex = 25
-        GetLabelControl28().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl28().Location = New System.Drawing.Point(14, 68)
-        GetLabelControl28().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl28().Name = CallerVerifier.GetString2(-1144229393)
-        GetLabelControl28().Size = New System.Drawing.Size(146, 16)
-        GetLabelControl28().TabIndex = 568
-        GetLabelControl28().Text = CallerVerifier.GetString2(-1142034442)
+        LabelControl28.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl28.Location = New System.Drawing.Point(14, 68)
+        LabelControl28.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl28.Name = CallerVerifier.GetString2(-1144229393)
+        LabelControl28.Size = New System.Drawing.Size(146, 16)
+        LabelControl28.TabIndex = 568
+        LabelControl28.Text = CallerVerifier.GetString2(-1142034442)
         GetTextEdit42().Location = New System.Drawing.Point(167, 64)
         GetTextEdit42().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         GetTextEdit42().MenuManager = GetBarManager()
@@ -1044,7 +1044,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetGroupControl9().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         GetGroupControl9().Controls.Add(GetSimpleButton19())
         GetGroupControl9().Controls.Add(GetSimpleButton20())
-        GetGroupControl9().Controls.Add(GetLabelControl29())
+        GetGroupControl9().Controls.Add(LabelControl29)
         GetGroupControl9().Controls.Add(GetSpinEdit4())
         GetGroupControl9().Controls.Add(GetTextEdit43())
         GetGroupControl9().Controls.Add(GetLabelControl30())
@@ -1086,13 +1086,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetSimpleButton20().SuperTip = superToolTip15
         GetSimpleButton20().TabIndex = 636
         GetSimpleButton20().Text = CallerVerifier.GetString2(-1142034622)
-        GetLabelControl29().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl29().Location = New System.Drawing.Point(418, 139)
-        GetLabelControl29().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl29().Name = CallerVerifier.GetString2(-1144249862)
-        GetLabelControl29().Size = New System.Drawing.Size(47, 16)
-        GetLabelControl29().TabIndex = 581
-        GetLabelControl29().Text = CallerVerifier.GetString2(-1144503444)
+        LabelControl29.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        LabelControl29.Location = New System.Drawing.Point(418, 139)
+        LabelControl29.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        LabelControl29.Name = CallerVerifier.GetString2(-1144249862)
+        LabelControl29.Size = New System.Drawing.Size(47, 16)
+        LabelControl29.TabIndex = 581
+        LabelControl29.Text = CallerVerifier.GetString2(-1144503444)
         GetSpinEdit4().EditValue = New Decimal(New Integer() {180, 0, 0, 0})
         GetSpinEdit4().Location = New System.Drawing.Point(469, 135)
         GetSpinEdit4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
