@@ -197,8 +197,10 @@ namespace DevExpress.XtraBars.Ribbon
         public Padding ItemTextPadding { get; set; }
     }
 
-    public class GalleryDropDown : PopupControl
+    public class GalleryDropDown : PopupControl, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public GalleryDropDown() { }
         public GalleryDropDown(IContainer container) { container?.Add(this); }
         public BaseGallery Gallery { get; } = new BaseGallery();

@@ -278,8 +278,10 @@ namespace DevExpress.XtraEditors
 namespace DevExpress.XtraEditors.DXErrorProvider
 {
     // Error marks beside editors, through a WinForms ErrorProvider.
-    public class DXErrorProvider : Component
+    public class DXErrorProvider : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
         public DXErrorProvider() { }
         public DXErrorProvider(IContainer container) : this() { container?.Add(this); }

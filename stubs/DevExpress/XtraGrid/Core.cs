@@ -226,8 +226,10 @@ namespace DevExpress.XtraGrid
 
 namespace DevExpress.XtraGrid.Views.Base
 {
-    public partial class BaseView : Component
+    public partial class BaseView : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         GridControl grid;
         internal int UpdateDepth;
 

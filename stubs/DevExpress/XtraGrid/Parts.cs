@@ -28,8 +28,10 @@ namespace DevExpress.XtraGrid.Views.Grid.Customization
 namespace DevExpress.XtraGrid
 {
     // A grid and an optional second pane; the second pane stays hidden until the split view is shown.
-    public class GridSplitContainer : ContainerControl
+    public class GridSplitContainer : ContainerControl, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public GridSplitContainer()
         {
             Panel2 = new GridSplitPanel { Dock = DockStyle.Bottom, Visible = false };
