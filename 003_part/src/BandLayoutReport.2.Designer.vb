@@ -8,7 +8,7 @@ Partial Public Class BandLayoutReport
     Friend WithEvents _detailCell42 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _detailCell52 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _footerTopLine As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents _groupFooter As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents _groupFooter2 As DevExpress.XtraReports.UI.GroupFooterBand
     Friend WithEvents _footerBottomLine As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents _footerTitleLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents _footerValueLabel As DevExpress.XtraReports.UI.XRLabel

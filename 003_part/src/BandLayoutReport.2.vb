@@ -24,117 +24,117 @@ Partial Public NotInheritable Class BandLayoutReport
         ' The resource manager reads the resources embedded with this class. In this method it is
         ' used only for the data source schema.
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(BandLayoutReport))
-        Me.ReportControl(New DevExpress.XtraReports.UI.DetailBand())
-        Me.LabelTwentyNine(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelThirty(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentySeven(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentyEight(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellTen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellEleven(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellTwelve(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellThirteen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellFourteen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelFifteen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelSixteen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelSeventeen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelEighteen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelNineteen(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwenty(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentyOne(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentyTwo(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentyThree(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentyFour(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentyFive(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelTwentySix(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.XRLine())
-        Me.ReportControl(New DevExpress.XtraReports.UI.TopMarginBand())
-        Me.ReportControl(New DevExpress.XtraReports.UI.BottomMarginBand())
-        Me.ReportControl(New DevExpress.XtraReports.UI.ReportHeaderBand())
-        Me.ReportControl(New DevExpress.XtraReports.UI.ReportFooterBand())
-        Me.ReportControl(New DevExpress.XtraReports.UI.DetailReportBand())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.DetailBand())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRTable())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRTableRow())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellFour(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellFive(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellSix(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellSeven(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.XRTable())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.XRTableRow())
-        Me.TableCellEight(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellNine(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellTen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellEleven(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellTwelve(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellThirteen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellFourteen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.ReportControl(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        Me.TableCellFive(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRPanel())
-        Me.LabelThirtyTwo(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControl(New DevExpress.XtraReports.Parameters.Parameter())
-        Me.LabelThirtyThree(New DevExpress.XtraReports.UI.XRLabel())
-        Me.LabelThirtyFour(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControlTwo(New DevExpress.XtraReports.Parameters.Parameter())
-        Me.LabelThirtyOne(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControl(New DevExpress.XtraReports.UI.GroupFooterBand())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellFour(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRLine())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.DetailReportBand())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.DetailBand())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.XRTable())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.XRTableRow())
-        Me.LabelFifteen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.LabelSixteen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.LabelSeventeen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell5(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.LabelEighteen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell1(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell3(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell6(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell7(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell8(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell9(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.LabelNineteen(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.TableCellThree(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        Me.SetFooterTopLine(New DevExpress.XtraReports.UI.XRLine())
-        Me.TableCellFour(New DevExpress.XtraReports.UI.XRTable())
-        Me.SetDetailRow(New DevExpress.XtraReports.UI.XRTableRow())
-        Me.SetDetailCell1(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetDetailCell2(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetDetailCell3(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell10(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetDetailCell4(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell2(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell4(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell11(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell12(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell13(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetFooterCell14(New DevExpress.XtraReports.UI.XRTableCell())
-        Me.SetDetailCell5(New DevExpress.XtraReports.UI.XRTableCell())
+        Me.ReportControl = New DevExpress.XtraReports.UI.DetailBand()
+        Me.LabelTwentyNine = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelThirty = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentySeven = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentyEight = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelEleven = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwelve = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelThirteen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelFourteen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelFifteen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelSixteen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelSeventeen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelEighteen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelNineteen = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwenty = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentyOne = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentyTwo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentyThree = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentyFour = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentyFive = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwentySix = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LineThree = New DevExpress.XtraReports.UI.XRLine()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.ReportFooter = New DevExpress.XtraReports.UI.ReportFooterBand()
+        Me.DetailReport = New DevExpress.XtraReports.UI.DetailReportBand()
+        Me.NestedDetail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.Table = New DevExpress.XtraReports.UI.XRTable()
+        Me.TableRow = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.TableCell = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellTwo = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellThree = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellFour = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellFive = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellSix = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellSeven = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableTwo = New DevExpress.XtraReports.UI.XRTable()
+        Me.TableRowTwo = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.TableCellEight = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellNine = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellTen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellEleven = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellTwelve = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellThirteen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellFourteen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.GroupHeader = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me.LabelFive = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Panel = New DevExpress.XtraReports.UI.XRPanel()
+        Me.LabelThirtyTwo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Parameter = New DevExpress.XtraReports.Parameters.Parameter()
+        Me.LabelThirtyThree = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelThirtyFour = New DevExpress.XtraReports.UI.XRLabel()
+        Me.ParameterTwo = New DevExpress.XtraReports.Parameters.Parameter()
+        Me.LabelThirtyOne = New DevExpress.XtraReports.UI.XRLabel()
         Me.GroupFooter = New DevExpress.XtraReports.UI.GroupFooterBand()
-        Me.SetExtraLabel2(New DevExpress.XtraReports.UI.XRLabel())
-        Me.SetExtraLabel1(New DevExpress.XtraReports.UI.XRLabel())
-        Me.SetFooterTitleLabel(New DevExpress.XtraReports.UI.XRLabel())
-        Me.SetFooterValueLabel(New DevExpress.XtraReports.UI.XRLabel())
-        Me.SetSummaryLine(New DevExpress.XtraReports.UI.XRLine())
-        Me.SetFooterBottomLine(New DevExpress.XtraReports.UI.XRLine())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.GroupHeaderBand())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.GroupFooterBand())
-        Me.TableCellSix(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellSeven(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellEight(New DevExpress.XtraReports.UI.XRLabel())
-        Me.TableCellNine(New DevExpress.XtraReports.UI.XRLabel())
-        Me.ReportControlTwo(New DevExpress.XtraReports.UI.XRLine())
-        Me.ReportControl(New DevExpress.XtraReports.UI.PageFooterBand())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRPageInfo())
-        Me.ReportControl(New DevExpress.XtraReports.UI.XRControlStyle())
+        Me.LabelThree = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelFour = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelTwo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Line = New DevExpress.XtraReports.UI.XRLine()
+        Me.Label = New DevExpress.XtraReports.UI.XRLabel()
+        Me.DetailReportTwo = New DevExpress.XtraReports.UI.DetailReportBand()
+        Me.DetailTwo = New DevExpress.XtraReports.UI.DetailBand()
+        Me.TableThree = New DevExpress.XtraReports.UI.XRTable()
+        Me.TableRowThree = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.TableCellFifteen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellSixteen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellSeventeen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell5 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellEighteen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell1 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell3 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell6 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell7 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell8 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell9 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TableCellNineteen = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.GroupHeaderThree = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me._footerTopLine = New DevExpress.XtraReports.UI.XRLine()
+        Me.TableFour = New DevExpress.XtraReports.UI.XRTable()
+        Me.TableRowFour = New DevExpress.XtraReports.UI.XRTableRow()
+        Me._detailCell12 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._detailCell22 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._detailCell32 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell10 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._detailCell42 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell2 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell4 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell11 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell12 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell13 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._footerCell14 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._detailCell52 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me._groupFooter2 = New DevExpress.XtraReports.UI.GroupFooterBand()
+        Me._extraLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me._extraLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me._footerTitleLabel = New DevExpress.XtraReports.UI.XRLabel()
+        Me._footerValueLabel = New DevExpress.XtraReports.UI.XRLabel()
+        Me._nestedLine = New DevExpress.XtraReports.UI.XRLine()
+        Me._footerBottomLine = New DevExpress.XtraReports.UI.XRLine()
+        Me.GroupHeaderTwo = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me.GroupFooterTwo = New DevExpress.XtraReports.UI.GroupFooterBand()
+        Me.LabelSix = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelSeven = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelEight = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LabelNine = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LineTwo = New DevExpress.XtraReports.UI.XRLine()
+        Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
+        Me.PageInfo = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.ControlStyle = New DevExpress.XtraReports.UI.XRControlStyle()
         ' BeginInit holds back each table's internal layout work until all its rows and cells are
         ' configured. Each call must be matched by the EndInit at the end of the method, in the
         ' same set of objects.
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'DetailReport
         '
-        Me.DetailReport().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.ReportControlTwo(), Me.GroupHeader(), Me.GroupFooter(), Me.DetailReportTwo()})
+        Me.DetailReport().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.NestedDetail(), Me.GroupHeader(), Me.GroupFooter(), Me.DetailReportTwo()})
         Me.DetailReport().DataMember = "ckn_SalesOrderDetail"
         Me.DetailReport().Dpi = 254.0!
         Me.DetailReport().Level = 0
@@ -472,13 +472,13 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'ReportControlTwo
         '
-        Me.ReportControlTwo().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Table(), Me.TableTwo()})
-        Me.ReportControlTwo().Dpi = 254.0!
+        Me.NestedDetail().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Table(), Me.TableTwo()})
+        Me.NestedDetail().Dpi = 254.0!
         ' The band height is exactly the two tables stacked: TableTwo is 60.85409 tall at Y 0, and
         ' Table starts at Y 60.85409 with height 52.91667, giving 113.7708. Resizing either table
         ' means moving the other and resetting this height.
-        Me.ReportControlTwo().HeightF = 113.7708!
-        Me.ReportControlTwo().Name = "Detail1"
+        Me.NestedDetail().HeightF = 113.7708!
+        Me.NestedDetail().Name = "Detail1"
         '
         'Table
         '
@@ -678,25 +678,25 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'GroupHeader
         '
-        Me.GroupHeader().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.TitleLabel(), Me.Panel()})
+        Me.GroupHeader().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.LabelFive(), Me.Panel()})
         Me.GroupHeader().Dpi = 254.0!
         Me.GroupHeader().HeightF = 92.60416!
         Me.GroupHeader().Name = "GroupHeader1"
         '
         'TitleLabel
         '
-        Me.TitleLabel().Dpi = 254.0!
-        Me.TitleLabel().Font = New System.Drawing.Font("Courier New", 16.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
+        Me.LabelFive().Dpi = 254.0!
+        Me.LabelFive().Font = New System.Drawing.Font("Courier New", 16.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle))
         ' The title ends at X about 1442.9 (692.76 + 750.12), just left of the panel at 1479.3, so
         ' the two do not overlap in the group header.
-        Me.TitleLabel().LocationFloat = New DevExpress.Utils.PointFloat(692.7604!, 1.458325!)
-        Me.TitleLabel().Name = "XrLabel4"
-        Me.TitleLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        Me.TitleLabel().SizeF = New System.Drawing.SizeF(750.124!, 66.14584!)
-        Me.TitleLabel().StylePriority.UseFont = False
-        Me.TitleLabel().StylePriority.UseTextAlignment = False
-        Me.TitleLabel().Text = "PICKING LIST"
-        Me.TitleLabel().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.LabelFive().LocationFloat = New DevExpress.Utils.PointFloat(692.7604!, 1.458325!)
+        Me.LabelFive().Name = "XrLabel4"
+        Me.LabelFive().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.LabelFive().SizeF = New System.Drawing.SizeF(750.124!, 66.14584!)
+        Me.LabelFive().StylePriority.UseFont = False
+        Me.LabelFive().StylePriority.UseTextAlignment = False
+        Me.LabelFive().Text = "PICKING LIST"
+        Me.LabelFive().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
         '
         'Panel
         '
@@ -896,7 +896,7 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'DetailReportTwo
         '
-        Me.DetailReportTwo().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.DetailTwo(), Me.GroupHeaderThree(), Me.GroupFooter})
+        Me.DetailReportTwo().Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.DetailTwo(), Me.GroupHeaderThree(), Me._groupFooter2})
         ' This data member is resolved under the enclosing detail report's data member, not at the
         ' report's top level.
         Me.DetailReportTwo().DataMember = "ckn_Customer"
@@ -932,7 +932,7 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'TableRowThree
         '
-        Me.TableRowThree().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.TableCellFifteen(), Me.TableCellSixteen(), Me.TableCellSeventeen(), Me.GetFooterCell5(), Me.TableCellEighteen(), Me.GetFooterCell1(), Me.GetFooterCell3(), Me.GetFooterCell6(), Me.GetFooterCell7(), Me.GetFooterCell8(), Me.GetFooterCell9(), Me.TableCellNineteen()})
+        Me.TableRowThree().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.TableCellFifteen(), Me.TableCellSixteen(), Me.TableCellSeventeen(), Me._footerCell5, Me.TableCellEighteen(), Me._footerCell1, Me._footerCell3, Me._footerCell6, Me._footerCell7, Me._footerCell8, Me._footerCell9, Me.TableCellNineteen()})
         Me.TableRowThree().Dpi = 254.0!
         Me.TableRowThree().Name = "XrTableRow3"
         Me.TableRowThree().Weight = 1.0R
@@ -979,14 +979,14 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'GetFooterCell5
         '
-        Me.GetFooterCell5().CanGrow = False
-        Me.GetFooterCell5().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "")})
-        Me.GetFooterCell5().Dpi = 254.0!
-        Me.GetFooterCell5().Name = "XrTableCell4"
-        Me.GetFooterCell5().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell5().Text = "XrTableCell4"
-        Me.GetFooterCell5().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.GetFooterCell5().Weight = 0.12330180398508495R
+        Me._footerCell5.CanGrow = False
+        Me._footerCell5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "")})
+        Me._footerCell5.Dpi = 254.0!
+        Me._footerCell5.Name = "XrTableCell4"
+        Me._footerCell5.StylePriority.UseTextAlignment = False
+        Me._footerCell5.Text = "XrTableCell4"
+        Me._footerCell5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me._footerCell5.Weight = 0.12330180398508495R
         '
         'TableCellEighteen
         '
@@ -1001,69 +1001,69 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'GetFooterCell1
         '
-        Me.GetFooterCell1().CanGrow = False
-        Me.GetFooterCell1().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "")})
-        Me.GetFooterCell1().Dpi = 254.0!
-        Me.GetFooterCell1().Name = "XrTableCell6"
-        Me.GetFooterCell1().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell1().Text = "XrTableCell6"
-        Me.GetFooterCell1().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.GetFooterCell1().Weight = 0.1997457230538337R
+        Me._footerCell1.CanGrow = False
+        Me._footerCell1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "")})
+        Me._footerCell1.Dpi = 254.0!
+        Me._footerCell1.Name = "XrTableCell6"
+        Me._footerCell1.StylePriority.UseTextAlignment = False
+        Me._footerCell1.Text = "XrTableCell6"
+        Me._footerCell1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._footerCell1.Weight = 0.1997457230538337R
         '
         'GetFooterCell3
         '
-        Me.GetFooterCell3().CanGrow = False
-        Me.GetFooterCell3().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "")})
-        Me.GetFooterCell3().Dpi = 254.0!
-        Me.GetFooterCell3().Name = "XrTableCell7"
-        Me.GetFooterCell3().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell3().Text = "XrTableCell7"
-        Me.GetFooterCell3().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.GetFooterCell3().Weight = 0.2368992140793199R
+        Me._footerCell3.CanGrow = False
+        Me._footerCell3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "")})
+        Me._footerCell3.Dpi = 254.0!
+        Me._footerCell3.Name = "XrTableCell7"
+        Me._footerCell3.StylePriority.UseTextAlignment = False
+        Me._footerCell3.Text = "XrTableCell7"
+        Me._footerCell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._footerCell3.Weight = 0.2368992140793199R
         '
         'GetFooterCell6
         '
-        Me.GetFooterCell6().CanGrow = False
-        Me.GetFooterCell6().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "{0:c} ")})
-        Me.GetFooterCell6().Dpi = 254.0!
-        Me.GetFooterCell6().Name = "XrTableCell9"
-        Me.GetFooterCell6().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell6().Text = "XrTableCell9"
-        Me.GetFooterCell6().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.GetFooterCell6().Weight = 0.14038487739451844R
+        Me._footerCell6.CanGrow = False
+        Me._footerCell6.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "{0:c} ")})
+        Me._footerCell6.Dpi = 254.0!
+        Me._footerCell6.Name = "XrTableCell9"
+        Me._footerCell6.StylePriority.UseTextAlignment = False
+        Me._footerCell6.Text = "XrTableCell9"
+        Me._footerCell6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._footerCell6.Weight = 0.14038487739451844R
         '
         'GetFooterCell7
         '
-        Me.GetFooterCell7().CanGrow = False
-        Me.GetFooterCell7().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_SalesOrder.CAMB_Branch", "{0:c} ")})
-        Me.GetFooterCell7().Dpi = 254.0!
-        Me.GetFooterCell7().Name = "XrTableCell10"
-        Me.GetFooterCell7().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell7().Text = "XrTableCell10"
-        Me.GetFooterCell7().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.GetFooterCell7().Weight = 0.16260362561992722R
+        Me._footerCell7.CanGrow = False
+        Me._footerCell7.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_SalesOrder.CAMB_Branch", "{0:c} ")})
+        Me._footerCell7.Dpi = 254.0!
+        Me._footerCell7.Name = "XrTableCell10"
+        Me._footerCell7.StylePriority.UseTextAlignment = False
+        Me._footerCell7.Text = "XrTableCell10"
+        Me._footerCell7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._footerCell7.Weight = 0.16260362561992722R
         '
         'GetFooterCell8
         '
-        Me.GetFooterCell8().CanGrow = False
-        Me.GetFooterCell8().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "")})
-        Me.GetFooterCell8().Dpi = 254.0!
-        Me.GetFooterCell8().Name = "XrTableCell12"
-        Me.GetFooterCell8().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell8().Text = "XrTableCell12"
-        Me.GetFooterCell8().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.GetFooterCell8().Weight = 0.09468043625727032R
+        Me._footerCell8.CanGrow = False
+        Me._footerCell8.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "", "")})
+        Me._footerCell8.Dpi = 254.0!
+        Me._footerCell8.Name = "XrTableCell12"
+        Me._footerCell8.StylePriority.UseTextAlignment = False
+        Me._footerCell8.Text = "XrTableCell12"
+        Me._footerCell8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me._footerCell8.Weight = 0.09468043625727032R
         '
         'GetFooterCell9
         '
-        Me.GetFooterCell9().CanGrow = False
-        Me.GetFooterCell9().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_Customer.CUS_Address", "{0:c} ")})
-        Me.GetFooterCell9().Dpi = 254.0!
-        Me.GetFooterCell9().Name = "XrTableCell13"
-        Me.GetFooterCell9().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell9().Text = "XrTableCell13"
-        Me.GetFooterCell9().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.GetFooterCell9().Weight = 0.1780399738571209R
+        Me._footerCell9.CanGrow = False
+        Me._footerCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_Customer.CUS_Address", "{0:c} ")})
+        Me._footerCell9.Dpi = 254.0!
+        Me._footerCell9.Name = "XrTableCell13"
+        Me._footerCell9.StylePriority.UseTextAlignment = False
+        Me._footerCell9.Text = "XrTableCell13"
+        Me._footerCell9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._footerCell9.Weight = 0.1780399738571209R
         '
         'TableCellNineteen
         '
@@ -1080,21 +1080,21 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'GroupHeaderThree
         '
-        Me.GroupHeaderThree().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.GetFooterTopLine(), Me.TableFour()})
+        Me.GroupHeaderThree().Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me._footerTopLine, Me.TableFour()})
         Me.GroupHeaderThree().Dpi = 254.0!
         Me.GroupHeaderThree().HeightF = 124.3542!
         Me.GroupHeaderThree().Name = "GroupHeader3"
         '
         'GetFooterTopLine
         '
-        Me.GetFooterTopLine().Dpi = 254.0!
+        Me._footerTopLine.Dpi = 254.0!
         ' This dash-dot rule near the top of the group header pairs with GetFooterBottomLine near
         ' the bottom of GetGroupFooter, framing each nested block.
-        Me.GetFooterTopLine().LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
-        Me.GetFooterTopLine().LineWidth = 3.0!
-        Me.GetFooterTopLine().LocationFloat = New DevExpress.Utils.PointFloat(5.291667!, 7.9375!)
-        Me.GetFooterTopLine().Name = "XrLine1"
-        Me.GetFooterTopLine().SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
+        Me._footerTopLine.LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
+        Me._footerTopLine.LineWidth = 3.0!
+        Me._footerTopLine.LocationFloat = New DevExpress.Utils.PointFloat(5.291667!, 7.9375!)
+        Me._footerTopLine.Name = "XrLine1"
+        Me._footerTopLine.SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
         '
         'TableFour
         '
@@ -1120,248 +1120,248 @@ Partial Public NotInheritable Class BandLayoutReport
         '
         'TableRowFour
         '
-        Me.TableRowFour().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.GetDetailCell1(), Me.GetDetailCell2(), Me.GetDetailCell3(), Me.GetFooterCell10(), Me.GetDetailCell4(), Me.GetFooterCell2(), Me.GetFooterCell4(), Me.GetFooterCell11(), Me.GetFooterCell12(), Me.GetFooterCell13(), Me.GetFooterCell14(), Me.GetDetailCell5()})
+        Me.TableRowFour().Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me._detailCell12, Me._detailCell22, Me._detailCell32, Me._footerCell10, Me._detailCell42, Me._footerCell2, Me._footerCell4, Me._footerCell11, Me._footerCell12, Me._footerCell13, Me._footerCell14, Me._detailCell52})
         Me.TableRowFour().Dpi = 254.0!
         Me.TableRowFour().Name = "XrTableRow4"
         Me.TableRowFour().Weight = 1.0R
         '
         'GetDetailCell1
         '
-        Me.GetDetailCell1().CanGrow = False
-        Me.GetDetailCell1().Dpi = 254.0!
-        Me.GetDetailCell1().Name = "XrTableCell14"
-        Me.GetDetailCell1().StylePriority.UseTextAlignment = False
-        Me.GetDetailCell1().Text = "Item No"
-        Me.GetDetailCell1().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetDetailCell1().Weight = 0.10892779962988045R
+        Me._detailCell12.CanGrow = False
+        Me._detailCell12.Dpi = 254.0!
+        Me._detailCell12.Name = "XrTableCell14"
+        Me._detailCell12.StylePriority.UseTextAlignment = False
+        Me._detailCell12.Text = "Item No"
+        Me._detailCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._detailCell12.Weight = 0.10892779962988045R
         '
         'GetDetailCell2
         '
-        Me.GetDetailCell2().CanGrow = False
-        Me.GetDetailCell2().Dpi = 254.0!
-        Me.GetDetailCell2().Name = "XrTableCell16"
-        Me.GetDetailCell2().StylePriority.UseTextAlignment = False
-        Me.GetDetailCell2().Text = "VatCode"
-        Me.GetDetailCell2().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetDetailCell2().Weight = 0.2244995803838031R
+        Me._detailCell22.CanGrow = False
+        Me._detailCell22.Dpi = 254.0!
+        Me._detailCell22.Name = "XrTableCell16"
+        Me._detailCell22.StylePriority.UseTextAlignment = False
+        Me._detailCell22.Text = "VatCode"
+        Me._detailCell22.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._detailCell22.Weight = 0.2244995803838031R
         '
         'GetDetailCell3
         '
-        Me.GetDetailCell3().CanGrow = False
-        Me.GetDetailCell3().Dpi = 254.0!
-        Me.GetDetailCell3().Name = "XrTableCell17"
-        Me.GetDetailCell3().StylePriority.UseTextAlignment = False
-        Me.GetDetailCell3().Text = "SOD_ItemDesc"
-        Me.GetDetailCell3().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetDetailCell3().Weight = 1.0426680532420463R
+        Me._detailCell32.CanGrow = False
+        Me._detailCell32.Dpi = 254.0!
+        Me._detailCell32.Name = "XrTableCell17"
+        Me._detailCell32.StylePriority.UseTextAlignment = False
+        Me._detailCell32.Text = "SOD_ItemDesc"
+        Me._detailCell32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._detailCell32.Weight = 1.0426680532420463R
         '
         'GetFooterCell10
         '
-        Me.GetFooterCell10().CanGrow = False
-        Me.GetFooterCell10().Dpi = 254.0!
-        Me.GetFooterCell10().Name = "XrTableCell18"
-        Me.GetFooterCell10().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell10().Text = "QtyInvoiced"
-        Me.GetFooterCell10().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell10().Weight = 0.1291533608961022R
+        Me._footerCell10.CanGrow = False
+        Me._footerCell10.Dpi = 254.0!
+        Me._footerCell10.Name = "XrTableCell18"
+        Me._footerCell10.StylePriority.UseTextAlignment = False
+        Me._footerCell10.Text = "QtyInvoiced"
+        Me._footerCell10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell10.Weight = 0.1291533608961022R
         '
         'GetDetailCell4
         '
-        Me.GetDetailCell4().CanGrow = False
-        Me.GetDetailCell4().Dpi = 254.0!
-        Me.GetDetailCell4().Name = "XrTableCell19"
-        Me.GetDetailCell4().StylePriority.UseTextAlignment = False
-        Me.GetDetailCell4().Text = "ckn_Assets"
-        Me.GetDetailCell4().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetDetailCell4().Weight = 0.18814508158450513R
+        Me._detailCell42.CanGrow = False
+        Me._detailCell42.Dpi = 254.0!
+        Me._detailCell42.Name = "XrTableCell19"
+        Me._detailCell42.StylePriority.UseTextAlignment = False
+        Me._detailCell42.Text = "ckn_Assets"
+        Me._detailCell42.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._detailCell42.Weight = 0.18814508158450513R
         '
         'GetFooterCell2
         '
-        Me.GetFooterCell2().CanGrow = False
-        Me.GetFooterCell2().Dpi = 254.0!
-        Me.GetFooterCell2().Name = "XrTableCell20"
-        Me.GetFooterCell2().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell2().Text = "UnitCost"
-        Me.GetFooterCell2().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell2().Weight = 0.20922618480279187R
+        Me._footerCell2.CanGrow = False
+        Me._footerCell2.Dpi = 254.0!
+        Me._footerCell2.Name = "XrTableCell20"
+        Me._footerCell2.StylePriority.UseTextAlignment = False
+        Me._footerCell2.Text = "UnitCost"
+        Me._footerCell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell2.Weight = 0.20922618480279187R
         '
         'GetFooterCell4
         '
-        Me.GetFooterCell4().CanGrow = False
-        Me.GetFooterCell4().Dpi = 254.0!
-        Me.GetFooterCell4().Font = New System.Drawing.Font("Courier New", 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
+        Me._footerCell4.CanGrow = False
+        Me._footerCell4.Dpi = 254.0!
+        Me._footerCell4.Font = New System.Drawing.Font("Courier New", 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
         ' Multiline lets this cell break text over several lines, but CanGrow is off. Only the
         ' lines that fit in the header row's height of about 97.9 are shown.
-        Me.GetFooterCell4().Multiline = True
-        Me.GetFooterCell4().Name = "DeliveryAddress"
-        Me.GetFooterCell4().StylePriority.UseFont = False
-        Me.GetFooterCell4().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell4().Text = "DeliveryAddress"
-        Me.GetFooterCell4().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell4().Weight = 0.24814309900574272R
+        Me._footerCell4.Multiline = True
+        Me._footerCell4.Name = "DeliveryAddress"
+        Me._footerCell4.StylePriority.UseFont = False
+        Me._footerCell4.StylePriority.UseTextAlignment = False
+        Me._footerCell4.Text = "DeliveryAddress"
+        Me._footerCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell4.Weight = 0.24814309900574272R
         '
         'GetFooterCell11
         '
-        Me.GetFooterCell11().CanGrow = False
-        Me.GetFooterCell11().Dpi = 254.0!
-        Me.GetFooterCell11().Name = "IGA_TOT"
-        Me.GetFooterCell11().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell11().Text = "IGA_TOT"
-        Me.GetFooterCell11().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell11().Weight = 0.14704765788404592R
+        Me._footerCell11.CanGrow = False
+        Me._footerCell11.Dpi = 254.0!
+        Me._footerCell11.Name = "IGA_TOT"
+        Me._footerCell11.StylePriority.UseTextAlignment = False
+        Me._footerCell11.Text = "IGA_TOT"
+        Me._footerCell11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell11.Weight = 0.14704765788404592R
         '
         'GetFooterCell12
         '
-        Me.GetFooterCell12().CanGrow = False
-        Me.GetFooterCell12().Dpi = 254.0!
-        Me.GetFooterCell12().Name = "VATNO"
-        Me.GetFooterCell12().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell12().Text = "VATNO"
-        Me.GetFooterCell12().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell12().Weight = 0.1703217561925144R
+        Me._footerCell12.CanGrow = False
+        Me._footerCell12.Dpi = 254.0!
+        Me._footerCell12.Name = "VATNO"
+        Me._footerCell12.StylePriority.UseTextAlignment = False
+        Me._footerCell12.Text = "VATNO"
+        Me._footerCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell12.Weight = 0.1703217561925144R
         '
         'GetFooterCell13
         '
-        Me.GetFooterCell13().CanGrow = False
-        Me.GetFooterCell13().Dpi = 254.0!
-        Me.GetFooterCell13().Name = "XrTableCell21"
-        Me.GetFooterCell13().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell13().Text = ""
-        Me.GetFooterCell13().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell13().Weight = 0.0991739664468318R
+        Me._footerCell13.CanGrow = False
+        Me._footerCell13.Dpi = 254.0!
+        Me._footerCell13.Name = "XrTableCell21"
+        Me._footerCell13.StylePriority.UseTextAlignment = False
+        Me._footerCell13.Text = ""
+        Me._footerCell13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell13.Weight = 0.0991739664468318R
         '
         'GetFooterCell14
         '
-        Me.GetFooterCell14().CanGrow = False
-        Me.GetFooterCell14().Dpi = 254.0!
-        Me.GetFooterCell14().Name = "XrTableCell22"
-        Me.GetFooterCell14().StylePriority.UseTextAlignment = False
-        Me.GetFooterCell14().Text = ""
-        Me.GetFooterCell14().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetFooterCell14().Weight = 0.1864899633707845R
+        Me._footerCell14.CanGrow = False
+        Me._footerCell14.Dpi = 254.0!
+        Me._footerCell14.Name = "XrTableCell22"
+        Me._footerCell14.StylePriority.UseTextAlignment = False
+        Me._footerCell14.Text = ""
+        Me._footerCell14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._footerCell14.Weight = 0.1864899633707845R
         '
         'GetDetailCell5
         '
-        Me.GetDetailCell5().CanGrow = False
-        Me.GetDetailCell5().Dpi = 254.0!
-        Me.GetDetailCell5().Name = "XrTableCell23"
-        Me.GetDetailCell5().StylePriority.UseTextAlignment = False
-        Me.GetDetailCell5().Text = "Del Date"
-        Me.GetDetailCell5().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.GetDetailCell5().Weight = 0.24758471890771616R
+        Me._detailCell52.CanGrow = False
+        Me._detailCell52.Dpi = 254.0!
+        Me._detailCell52.Name = "XrTableCell23"
+        Me._detailCell52.StylePriority.UseTextAlignment = False
+        Me._detailCell52.Text = "Del Date"
+        Me._detailCell52.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me._detailCell52.Weight = 0.24758471890771616R
         '
-        'GetGroupFooter
+        '_groupFooter2
         '
-        Me.GroupFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.GetExtraLabel2(), Me.GetExtraLabel1(), Me.GetFooterTitleLabel(), Me.GetFooterValueLabel(), Me.GetSummaryLine(), Me.GetFooterBottomLine()})
-        Me.GroupFooter.Dpi = 254.0!
-        Me.GroupFooter.HeightF = 164.0417!
-        Me.GroupFooter.Name = "GroupFooter4"
+        Me._groupFooter2.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me._extraLabel2, Me._extraLabel1, Me._footerTitleLabel, Me._footerValueLabel, Me._nestedLine, Me._footerBottomLine})
+        Me._groupFooter2.Dpi = 254.0!
+        Me._groupFooter2.HeightF = 164.0417!
+        Me._groupFooter2.Name = "GroupFooter4"
         '
         'GetExtraLabel2
         '
-        Me.GetExtraLabel2().BackColor = System.Drawing.Color.LightGray
-        Me.GetExtraLabel2().Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+        Me._extraLabel2.BackColor = System.Drawing.Color.LightGray
+        Me._extraLabel2.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.GetExtraLabel2().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_SalesOrder.CAMB_Branch")})
-        Me.GetExtraLabel2().Dpi = 254.0!
-        Me.GetExtraLabel2().Font = New System.Drawing.Font("Courier New", 11.0!)
-        Me.GetExtraLabel2().LocationFloat = New DevExpress.Utils.PointFloat(2111.613!, 35.58326!)
-        Me.GetExtraLabel2().Name = "VAT No"
-        Me.GetExtraLabel2().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        Me.GetExtraLabel2().SizeF = New System.Drawing.SizeF(183.2915!, 62.31249!)
-        Me.GetExtraLabel2().StylePriority.UseBackColor = False
-        Me.GetExtraLabel2().StylePriority.UseBorders = False
-        Me.GetExtraLabel2().StylePriority.UseFont = False
-        Me.GetExtraLabel2().StylePriority.UseTextAlignment = False
+        Me._extraLabel2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_SalesOrder.CAMB_Branch")})
+        Me._extraLabel2.Dpi = 254.0!
+        Me._extraLabel2.Font = New System.Drawing.Font("Courier New", 11.0!)
+        Me._extraLabel2.LocationFloat = New DevExpress.Utils.PointFloat(2111.613!, 35.58326!)
+        Me._extraLabel2.Name = "VAT No"
+        Me._extraLabel2.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me._extraLabel2.SizeF = New System.Drawing.SizeF(183.2915!, 62.31249!)
+        Me._extraLabel2.StylePriority.UseBackColor = False
+        Me._extraLabel2.StylePriority.UseBorders = False
+        Me._extraLabel2.StylePriority.UseFont = False
+        Me._extraLabel2.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:c} "
         XrSummary8.IgnoreNullValues = True
         XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        Me.GetExtraLabel2().Summary = XrSummary8
-        Me.GetExtraLabel2().Text = "VAT No"
-        Me.GetExtraLabel2().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._extraLabel2.Summary = XrSummary8
+        Me._extraLabel2.Text = "VAT No"
+        Me._extraLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
         'GetExtraLabel1
         '
-        Me.GetExtraLabel1().BackColor = System.Drawing.Color.LightGray
-        Me.GetExtraLabel1().Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+        Me._extraLabel1.BackColor = System.Drawing.Color.LightGray
+        Me._extraLabel1.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.GetExtraLabel1().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_Customer.CUS_Address")})
-        Me.GetExtraLabel1().Dpi = 254.0!
-        Me.GetExtraLabel1().Font = New System.Drawing.Font("Courier New", 11.0!)
-        Me.GetExtraLabel1().LocationFloat = New DevExpress.Utils.PointFloat(2366.276!, 35.58326!)
-        Me.GetExtraLabel1().Name = "Franchise="
-        Me.GetExtraLabel1().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        Me.GetExtraLabel1().SizeF = New System.Drawing.SizeF(177.6902!, 62.31249!)
-        Me.GetExtraLabel1().StylePriority.UseBackColor = False
-        Me.GetExtraLabel1().StylePriority.UseBorders = False
-        Me.GetExtraLabel1().StylePriority.UseFont = False
-        Me.GetExtraLabel1().StylePriority.UseTextAlignment = False
+        Me._extraLabel1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_Customer.CUS_Address")})
+        Me._extraLabel1.Dpi = 254.0!
+        Me._extraLabel1.Font = New System.Drawing.Font("Courier New", 11.0!)
+        Me._extraLabel1.LocationFloat = New DevExpress.Utils.PointFloat(2366.276!, 35.58326!)
+        Me._extraLabel1.Name = "Franchise="
+        Me._extraLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me._extraLabel1.SizeF = New System.Drawing.SizeF(177.6902!, 62.31249!)
+        Me._extraLabel1.StylePriority.UseBackColor = False
+        Me._extraLabel1.StylePriority.UseBorders = False
+        Me._extraLabel1.StylePriority.UseFont = False
+        Me._extraLabel1.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:c} "
         XrSummary9.IgnoreNullValues = True
         XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        Me.GetExtraLabel1().Summary = XrSummary9
-        Me.GetExtraLabel1().Text = "Franchise="
-        Me.GetExtraLabel1().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._extraLabel1.Summary = XrSummary9
+        Me._extraLabel1.Text = "Franchise="
+        Me._extraLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
         'GetFooterTitleLabel
         '
-        Me.GetFooterTitleLabel().BackColor = System.Drawing.Color.LightGray
-        Me.GetFooterTitleLabel().Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+        Me._footerTitleLabel.BackColor = System.Drawing.Color.LightGray
+        Me._footerTitleLabel.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.GetFooterTitleLabel().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_Customer.Income")})
-        Me.GetFooterTitleLabel().Dpi = 254.0!
-        Me.GetFooterTitleLabel().Font = New System.Drawing.Font("Courier New", 11.0!)
+        Me._footerTitleLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ckn_Customer.Income")})
+        Me._footerTitleLabel.Dpi = 254.0!
+        Me._footerTitleLabel.Font = New System.Drawing.Font("Courier New", 11.0!)
         ' This box ends at about 2779.865 (2543.967 + 235.8984), flush with TableThree's right
         ' edge. GetExtraLabel1 ends exactly where this box begins.
-        Me.GetFooterTitleLabel().LocationFloat = New DevExpress.Utils.PointFloat(2543.967!, 35.58326!)
-        Me.GetFooterTitleLabel().Name = "Customer Name"
-        Me.GetFooterTitleLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        Me.GetFooterTitleLabel().SizeF = New System.Drawing.SizeF(235.8984!, 62.31249!)
-        Me.GetFooterTitleLabel().StylePriority.UseBackColor = False
-        Me.GetFooterTitleLabel().StylePriority.UseBorders = False
-        Me.GetFooterTitleLabel().StylePriority.UseFont = False
-        Me.GetFooterTitleLabel().StylePriority.UseTextAlignment = False
+        Me._footerTitleLabel.LocationFloat = New DevExpress.Utils.PointFloat(2543.967!, 35.58326!)
+        Me._footerTitleLabel.Name = "Customer Name"
+        Me._footerTitleLabel.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me._footerTitleLabel.SizeF = New System.Drawing.SizeF(235.8984!, 62.31249!)
+        Me._footerTitleLabel.StylePriority.UseBackColor = False
+        Me._footerTitleLabel.StylePriority.UseBorders = False
+        Me._footerTitleLabel.StylePriority.UseFont = False
+        Me._footerTitleLabel.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:c} "
         XrSummary10.IgnoreNullValues = True
         XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
-        Me.GetFooterTitleLabel().Summary = XrSummary10
-        Me.GetFooterTitleLabel().Text = "Customer Name"
-        Me.GetFooterTitleLabel().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me._footerTitleLabel.Summary = XrSummary10
+        Me._footerTitleLabel.Text = "Customer Name"
+        Me._footerTitleLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
         'GetFooterValueLabel
         '
-        Me.GetFooterValueLabel().Dpi = 254.0!
-        Me.GetFooterValueLabel().Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.GetFooterValueLabel().LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 35.58326!)
-        Me.GetFooterValueLabel().Name = "LocationLabel"
-        Me.GetFooterValueLabel().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        Me.GetFooterValueLabel().SizeF = New System.Drawing.SizeF(349.25!, 62.31249!)
-        Me.GetFooterValueLabel().StylePriority.UseFont = False
-        Me.GetFooterValueLabel().Text = "Order Line"
+        Me._footerValueLabel.Dpi = 254.0!
+        Me._footerValueLabel.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold)
+        Me._footerValueLabel.LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 35.58326!)
+        Me._footerValueLabel.Name = "LocationLabel"
+        Me._footerValueLabel.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me._footerValueLabel.SizeF = New System.Drawing.SizeF(349.25!, 62.31249!)
+        Me._footerValueLabel.StylePriority.UseFont = False
+        Me._footerValueLabel.Text = "Order Line"
         '
         'GetSummaryLine
         '
-        Me.GetSummaryLine().Dpi = 254.0!
-        Me.GetSummaryLine().LineWidth = 3.0!
+        Me._nestedLine.Dpi = 254.0!
+        Me._nestedLine.LineWidth = 3.0!
         ' The rule spans X about 1713.07 to 2772.0, starting at the same X as GetFooterValueLabel
         ' below it.
-        Me.GetSummaryLine().LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 19.70826!)
-        Me.GetSummaryLine().Name = "OrderIGA"
-        Me.GetSummaryLine().SizeF = New System.Drawing.SizeF(1058.929!, 5.291667!)
+        Me._nestedLine.LocationFloat = New DevExpress.Utils.PointFloat(1713.071!, 19.70826!)
+        Me._nestedLine.Name = "OrderIGA"
+        Me._nestedLine.SizeF = New System.Drawing.SizeF(1058.929!, 5.291667!)
         '
         'GetFooterBottomLine
         '
-        Me.GetFooterBottomLine().Dpi = 254.0!
-        Me.GetFooterBottomLine().LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
-        Me.GetFooterBottomLine().LineWidth = 3.0!
+        Me._footerBottomLine.Dpi = 254.0!
+        Me._footerBottomLine.LineStyle = System.Drawing.Drawing2D.DashStyle.DashDot
+        Me._footerBottomLine.LineWidth = 3.0!
         ' At Y about 128.19 this rule sits inside the footer's 164.0417 height. Its width of about
         ' 2788.7 from X 5.29 ends near 2794, within the 2799 printable width.
-        Me.GetFooterBottomLine().LocationFloat = New DevExpress.Utils.PointFloat(5.291667!, 128.1874!)
-        Me.GetFooterBottomLine().Name = "Chk"
-        Me.GetFooterBottomLine().SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
+        Me._footerBottomLine.LocationFloat = New DevExpress.Utils.PointFloat(5.291667!, 128.1874!)
+        Me._footerBottomLine.Name = "Chk"
+        Me._footerBottomLine.SizeF = New System.Drawing.SizeF(2788.708!, 5.291667!)
         '
         'GroupHeaderTwo
         '

@@ -19,9 +19,9 @@ Partial Public NotInheritable Class BarGridForm
             ' scalar minus that value. For example, a scalar of 10 and an edit value of 3 put "7"
             ' into the query. A value of zero or less uses a fixed replacement instead and skips
             ' the database call.
-            If GetEditValueItem.EditValue > 0 Then
+            If EditValueItem.EditValue > 0 Then
                 Me._longValue1 = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142669110))
-                _resolvedText = _ownerName.Replace(CallerVerifier.GetString2(-1142669149), (Me._longValue1 - GetEditValueItem.EditValue).ToString)
+                _resolvedText = _ownerName.Replace(CallerVerifier.GetString2(-1142669149), (Me._longValue1 - EditValueItem.EditValue).ToString)
             Else
                 _resolvedText = _ownerName.Replace(CallerVerifier.GetString2(-1142669149), CallerVerifier.GetString2(-1144099316))
             End If

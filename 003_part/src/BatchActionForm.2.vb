@@ -18,40 +18,40 @@ Partial Public NotInheritable Class BatchActionForm
     Private Sub InitializeControls(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             _selectedFiles = SourcePaths.Split(CChar(","))
-            GetSourcePathsEdit().Text = SourcePaths
-            GetMenuItem().Text = My.Resources.ResourceManager.GetString("5180", Converter.CultureInfo) + _selectedFiles.Length.ToString + My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo)
-            GetModeLookUpEdit().Tag = My.Resources.ResourceManager.GetString("10159", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5129", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("5179", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("1383", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1385", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("760", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1384", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5137", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1388", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5183", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1386", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5184", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("11400", Converter.CultureInfo)
-            GridHelper.BindLookUpFromFile(GetModeLookUpEdit(), CStr(GetModeLookUpEdit().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
-            GetModeLookUpEdit().EditValue = 0
-            GetLookUpEdit1().Tag = My.Resources.ResourceManager.GetString("10159", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5130", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("5179", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("12430", Converter.CultureInfo)) & "İŞLEM KATEGORİSİ"
-            GridHelper.BindLookUpFromFile(GetLookUpEdit1(), CStr(GetLookUpEdit1().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
-            GetLookUpEdit1().EditValue = 0
+            _notesMemo.Text = SourcePaths
+            Me.Text = My.Resources.ResourceManager.GetString("5180", Converter.CultureInfo) + _selectedFiles.Length.ToString + My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo)
+            _firstLookUp.Tag = My.Resources.ResourceManager.GetString("10159", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5129", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("5179", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("1383", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1385", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("760", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1384", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5137", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1388", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5183", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1386", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5184", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("11400", Converter.CultureInfo)
+            GridHelper.BindLookUpFromFile(_firstLookUp, CStr(_firstLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
+            _firstLookUp.EditValue = 0
+            _fourthLookUp.Tag = My.Resources.ResourceManager.GetString("10159", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5130", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("5179", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("12430", Converter.CultureInfo)) & "İŞLEM KATEGORİSİ"
+            GridHelper.BindLookUpFromFile(_fourthLookUp, CStr(_fourthLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
+            _fourthLookUp.EditValue = 0
 
-            GetTextEdit1().Text = DatabaseHelper.abrd
-            GridHelper.BindLookUpTable(GetValueLookUpEdit(), RemoteSync.LoadSortedTree("{click}", String.Empty), My.Resources.ResourceManager.GetString("12400", Converter.CultureInfo), "{click}", My.Resources.ResourceManager.GetString("12401", Converter.CultureInfo), False, 12)
-            GetLookUpEdit3().Tag = My.Resources.ResourceManager.GetString("379", Converter.CultureInfo)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit3(), CStr(GetLookUpEdit3().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
-            GetLookUpEdit2().Tag = My.Resources.ResourceManager.GetString("818", Converter.CultureInfo)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit2(), CStr(GetLookUpEdit2().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
-            GetLookUpEdit5().Tag = My.Resources.ResourceManager.GetString("821", Converter.CultureInfo)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit5(), CStr(GetLookUpEdit5().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
-            GetLookUpEdit4().Tag = My.Resources.ResourceManager.GetString("819", Converter.CultureInfo)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit4(), CStr(GetLookUpEdit4().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
-            GetPeriodLookUpEdit().Tag = My.Resources.ResourceManager.GetString("6000", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("12110", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("12111", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("1400", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1384", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5185", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("11400", Converter.CultureInfo)
-            GridHelper.BindLookUpFromFile(GetPeriodLookUpEdit(), CStr(GetPeriodLookUpEdit().Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
-            GetPeriodLookUpEdit().EditValue = 1
+            _fifthTextBox.Text = DatabaseHelper.abrd
+            GridHelper.BindLookUpTable(_secondLookUp, RemoteSync.LoadSortedTree("{click}", String.Empty), My.Resources.ResourceManager.GetString("12400", Converter.CultureInfo), "{click}", My.Resources.ResourceManager.GetString("12401", Converter.CultureInfo), False, 12)
+            _sixthLookUp.Tag = My.Resources.ResourceManager.GetString("379", Converter.CultureInfo)
+            GridHelper.BindLookUpFromFile(_sixthLookUp, CStr(_sixthLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
+            _fifthLookUp.Tag = My.Resources.ResourceManager.GetString("818", Converter.CultureInfo)
+            GridHelper.BindLookUpFromFile(_fifthLookUp, CStr(_fifthLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
+            _seventhLookUp.Tag = My.Resources.ResourceManager.GetString("821", Converter.CultureInfo)
+            GridHelper.BindLookUpFromFile(_seventhLookUp, CStr(_seventhLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
+            _eighthLookUp.Tag = My.Resources.ResourceManager.GetString("819", Converter.CultureInfo)
+            GridHelper.BindLookUpFromFile(_eighthLookUp, CStr(_eighthLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)
+            _thirdLookUp.Tag = My.Resources.ResourceManager.GetString("6000", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("12110", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("12111", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("1400", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("1384", Converter.CultureInfo) & TranslationModule.Translate(My.Resources.ResourceManager.GetString("5185", Converter.CultureInfo)) & My.Resources.ResourceManager.GetString("11400", Converter.CultureInfo)
+            GridHelper.BindLookUpFromFile(_thirdLookUp, CStr(_thirdLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
+            _thirdLookUp.EditValue = 1
 
-            GetPercentTextEdit().EditValue = 0.0
-            GridHelper.ApplyNumericMask(GetPercentTextEdit(), 2, 2)
-            GetAmountTextEdit().EditValue = 0.0
-            GridHelper.ApplyNumericMask(GetAmountTextEdit(), 2, 2)
-            GetValueTextEdit().EditValue = 0.0
-            GridHelper.ApplyNumericMask(GetValueTextEdit(), 4, 4)
-            GetRateTextEdit().EditValue = 0.0
-            GridHelper.ApplyNumericMask(GetRateTextEdit(), 2, 2)
+            _firstTextBox.EditValue = 0.0
+            GridHelper.ApplyNumericMask(_firstTextBox, 2, 2)
+            _thirdTextBox.EditValue = 0.0
+            GridHelper.ApplyNumericMask(_thirdTextBox, 2, 2)
+            _secondTextBox.EditValue = 0.0
+            GridHelper.ApplyNumericMask(_secondTextBox, 4, 4)
+            _fourthTextBox.EditValue = 0.0
+            GridHelper.ApplyNumericMask(_fourthTextBox, 2, 2)
 
-            GetStartDateEdit().DateTime = Now
-            GetEndDateEdit().DateTime = Now
+            _firstDatePicker.DateTime = Now
+            _secondDatePicker.DateTime = Now
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class BatchActionForm
 
     Private Function GetModeLabel() As String
         Try
-            Select Case GetModeLookUpEdit().EditValue
+            Select Case _firstLookUp.EditValue
                 Case 0
                     Return My.Resources.ResourceManager.GetString("631", Converter.CultureInfo)
                 Case 1
@@ -93,24 +93,24 @@ Partial Public NotInheritable Class BatchActionForm
             If XtraMessageBox.Show(TranslationModule.Translate(My.Resources.ResourceManager.GetString("845", Converter.CultureInfo)), TranslationModule.Translate(My.Resources.ResourceManager.GetString("2727", Converter.CultureInfo)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim ff As Integer
                 Dim tex As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = _selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = _selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 For ff = 0 To _selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
-                    tex.Add(My.Resources.ResourceManager.GetString("2726", Converter.CultureInfo) & modeLabel & My.Resources.ResourceManager.GetString("3649", Converter.CultureInfo) & IIf(GetModeCheckEdit().Checked, DataAccess.ExportFolderName, DataAccess.ConfigFileName) & My.Resources.ResourceManager.GetString("5182", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
+                    tex.Add(My.Resources.ResourceManager.GetString("2726", Converter.CultureInfo) & modeLabel & My.Resources.ResourceManager.GetString("3649", Converter.CultureInfo) & IIf(_firstCheckBox.Checked, DataAccess.ExportFolderName, DataAccess.ConfigFileName) & My.Resources.ResourceManager.GetString("5182", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
                 Next
                 If tex.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().lue = True
-                ServiceRegistry.GetSlot104().lut(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().luk(SourcePaths)
-                ServiceRegistry.GetSlot104().lue = False
+                ServiceRegistry.GetSlot104().IsReloading = True
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSlot104().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -120,10 +120,10 @@ Partial Public NotInheritable Class BatchActionForm
 
     Private Sub UpdateCheckCaption(sender As Object, e As System.EventArgs)
         Try
-            If GetModeCheckEdit().Checked Then
-                GetModeCheckEdit().Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("11390", Converter.CultureInfo))
+            If _firstCheckBox.Checked Then
+                _firstCheckBox.Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("11390", Converter.CultureInfo))
             Else
-                GetModeCheckEdit().Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("11389", Converter.CultureInfo))
+                _firstCheckBox.Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("11389", Converter.CultureInfo))
             End If
         Catch
 
@@ -138,29 +138,29 @@ Partial Public NotInheritable Class BatchActionForm
                 LogPrefix = My.Resources.ResourceManager.GetString("11354", Converter.CultureInfo)
 
                 Dim tex As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = _selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = _selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 For ff = 0 To _selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
                     If DataAccess.IsDirty Then
-                        LogLine = My.Resources.ResourceManager.GetString("11453", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("1027", Converter.CultureInfo) & GetValueLookUpEdit().EditValue & My.Resources.ResourceManager.GetString("11756", Converter.CultureInfo) & My.Resources.ResourceManager.GetString("11755", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("11757", Converter.CultureInfo) & GetValueLookUpEdit().EditValue & My.Resources.ResourceManager.GetString("11549", Converter.CultureInfo)
+                        LogLine = My.Resources.ResourceManager.GetString("11453", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("1027", Converter.CultureInfo) & _secondLookUp.EditValue & My.Resources.ResourceManager.GetString("11756", Converter.CultureInfo) & My.Resources.ResourceManager.GetString("11755", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("11757", Converter.CultureInfo) & _secondLookUp.EditValue & My.Resources.ResourceManager.GetString("11549", Converter.CultureInfo)
                     Else
-                        LogLine = My.Resources.ResourceManager.GetString("11453", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("1027", Converter.CultureInfo) & GetValueLookUpEdit().EditValue & My.Resources.ResourceManager.GetString("11756", Converter.CultureInfo) & My.Resources.ResourceManager.GetString("11350", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("11757", Converter.CultureInfo) & GetValueLookUpEdit().EditValue & My.Resources.ResourceManager.GetString("3650", Converter.CultureInfo) & DataAccess.FalseText & My.Resources.ResourceManager.GetString("11902", Converter.CultureInfo)
+                        LogLine = My.Resources.ResourceManager.GetString("11453", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("1027", Converter.CultureInfo) & _secondLookUp.EditValue & My.Resources.ResourceManager.GetString("11756", Converter.CultureInfo) & My.Resources.ResourceManager.GetString("11350", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("11757", Converter.CultureInfo) & _secondLookUp.EditValue & My.Resources.ResourceManager.GetString("3650", Converter.CultureInfo) & DataAccess.FalseText & My.Resources.ResourceManager.GetString("11902", Converter.CultureInfo)
                     End If
                     tex.Add(LogPrefix & LogLine)
                 Next
                 If tex.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().lue = True
-                ServiceRegistry.GetSlot104().lut(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().luk(SourcePaths)
-                ServiceRegistry.GetSlot104().lue = False
+                ServiceRegistry.GetSlot104().IsReloading = True
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSlot104().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -171,24 +171,24 @@ Partial Public NotInheritable Class BatchActionForm
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(My.Resources.ResourceManager.GetString("845", Converter.CultureInfo)), TranslationModule.Translate(My.Resources.ResourceManager.GetString("2727", Converter.CultureInfo)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim tex As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = _selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = _selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 For ff = 0 To _selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
-                    tex.Add(My.Resources.ResourceManager.GetString("11452", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("11751", Converter.CultureInfo) & GetValueLookUpEdit().EditValue & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
+                    tex.Add(My.Resources.ResourceManager.GetString("11452", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("11751", Converter.CultureInfo) & _secondLookUp.EditValue & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
                 Next
                 If tex.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().lue = True
-                ServiceRegistry.GetSlot104().lut(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().luk(SourcePaths)
-                ServiceRegistry.GetSlot104().lue = False
+                ServiceRegistry.GetSlot104().IsReloading = True
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSlot104().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -198,10 +198,10 @@ Partial Public NotInheritable Class BatchActionForm
 
     Private Sub UpdateOptionCaption(sender As Object, e As System.EventArgs)
         Try
-            If GetOptionCheckEdit().Checked Then
-                GetOptionCheckEdit().Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("12465", Converter.CultureInfo))
+            If _secondCheckBox.Checked Then
+                _secondCheckBox.Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("12465", Converter.CultureInfo))
             Else
-                GetOptionCheckEdit().Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("12472", Converter.CultureInfo))
+                _secondCheckBox.Text = TranslationModule.Translate(My.Resources.ResourceManager.GetString("12472", Converter.CultureInfo))
             End If
         Catch
 
@@ -216,28 +216,28 @@ Partial Public NotInheritable Class BatchActionForm
                 Dim salparamettr As String
                 Dim gelendo As Decimal
                 Dim donhesap As Decimal
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = _selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = _selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 _resultTable = DataAccess2.FillDataTable(My.Resources.ResourceManager.GetString("6606", Converter.CultureInfo), My.Resources.ResourceManager.GetString("6607", Converter.CultureInfo))
                 _resultTable.PrimaryKey = {_resultTable.Columns(My.Resources.ResourceManager.GetString("804", Converter.CultureInfo))}
                 salparamettr = String.Empty
-                If GetPeriodLookUpEdit().EditValue = 1 Then
-                    If GetOptionCheckEdit().Checked Then
+                If _thirdLookUp.EditValue = 1 Then
+                    If _secondCheckBox.Checked Then
                         salparamettr = My.Resources.ResourceManager.GetString("11340", Converter.CultureInfo)
                     Else
                         salparamettr = My.Resources.ResourceManager.GetString("11102", Converter.CultureInfo)
                     End If
-                ElseIf GetPeriodLookUpEdit().EditValue = 2 Then
-                    If GetOptionCheckEdit().Checked Then
+                ElseIf _thirdLookUp.EditValue = 2 Then
+                    If _secondCheckBox.Checked Then
                         salparamettr = My.Resources.ResourceManager.GetString("11342", Converter.CultureInfo)
                     Else
                         salparamettr = My.Resources.ResourceManager.GetString("11121", Converter.CultureInfo)
                     End If
-                ElseIf GetPeriodLookUpEdit().EditValue = 3 Then
-                    If GetOptionCheckEdit().Checked Then
+                ElseIf _thirdLookUp.EditValue = 3 Then
+                    If _secondCheckBox.Checked Then
                         salparamettr = My.Resources.ResourceManager.GetString("11339", Converter.CultureInfo)
                     Else
                         salparamettr = My.Resources.ResourceManager.GetString("11124", Converter.CultureInfo)
@@ -245,24 +245,24 @@ Partial Public NotInheritable Class BatchActionForm
                 End If
 
                 For ff = 0 To _selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     gelendo = SqlClauseBuilder.FindDecimalValue(_resultTable, salparamettr, CInt(_selectedFiles(ff)))
-                    If GetSkipZeroCheckEdit().Checked And gelendo = 0 Then
+                    If _thirdCheckBox.Checked And gelendo = 0 Then
                         Continue For
                     End If
-                    donhesap = Math.Round(gelendo + gelendo * GetPercentTextEdit().EditValue / 100, Convert.ToInt32(GetDecimalsEdit().EditValue))
+                    donhesap = Math.Round(gelendo + gelendo * _firstTextBox.EditValue / 100, Convert.ToInt32(_firstSpinner.EditValue))
                     tex.Add(My.Resources.ResourceManager.GetString("11449", Converter.CultureInfo) & AppHelper.NormalizeDecimalPoint(CStr(donhesap)) & My.Resources.ResourceManager.GetString("11448", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
                 Next
                 If tex.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().lue = True
-                ServiceRegistry.GetSlot104().lut(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().luk(SourcePaths)
-                ServiceRegistry.GetSlot104().lue = False
+                ServiceRegistry.GetSlot104().IsReloading = True
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSlot104().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -274,26 +274,26 @@ Partial Public NotInheritable Class BatchActionForm
 
     Private Sub ExportWithPrefixText(sender As Object, e As System.EventArgs)
         Try
-            If XtraMessageBox.Show(String.Format(TranslationModule.Translate(My.Resources.ResourceManager.GetString("12183", Converter.CultureInfo)), GetValueTextEdit().Text), TranslationModule.Translate(My.Resources.ResourceManager.GetString("2727", Converter.CultureInfo)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+            If XtraMessageBox.Show(String.Format(TranslationModule.Translate(My.Resources.ResourceManager.GetString("12183", Converter.CultureInfo)), _secondTextBox.Text), TranslationModule.Translate(My.Resources.ResourceManager.GetString("2727", Converter.CultureInfo)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim tex As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = _selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = _selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 For ff = 0 To _selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
-                    tex.Add(My.Resources.ResourceManager.GetString("11449", Converter.CultureInfo) & FormatDecimalValue(GetValueTextEdit().EditValue) & My.Resources.ResourceManager.GetString("11448", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
+                    tex.Add(My.Resources.ResourceManager.GetString("11449", Converter.CultureInfo) & FormatDecimalValue(_secondTextBox.EditValue) & My.Resources.ResourceManager.GetString("11448", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
                 Next
                 If tex.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().lue = True
-                ServiceRegistry.GetSlot104().lut(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().luk(SourcePaths)
-                ServiceRegistry.GetSlot104().lue = False
+                ServiceRegistry.GetSlot104().IsReloading = True
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSlot104().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -302,26 +302,26 @@ Partial Public NotInheritable Class BatchActionForm
 
     Private Sub ExportWithAmountText(sender As Object, e As System.EventArgs)
         Try
-            If XtraMessageBox.Show(String.Format(TranslationModule.Translate(My.Resources.ResourceManager.GetString("12181", Converter.CultureInfo)), GetAmountTextEdit().Text), TranslationModule.Translate(My.Resources.ResourceManager.GetString("2727", Converter.CultureInfo)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+            If XtraMessageBox.Show(String.Format(TranslationModule.Translate(My.Resources.ResourceManager.GetString("12181", Converter.CultureInfo)), _thirdTextBox.Text), TranslationModule.Translate(My.Resources.ResourceManager.GetString("2727", Converter.CultureInfo)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim tex As New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = _selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = _selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 For ff = 0 To _selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
-                    tex.Add(My.Resources.ResourceManager.GetString("11454", Converter.CultureInfo) & FormatDecimalValue(GetAmountTextEdit().EditValue) & My.Resources.ResourceManager.GetString("11762", Converter.CultureInfo) & GetTargetEdit().EditValue & My.Resources.ResourceManager.GetString("11763", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
+                    tex.Add(My.Resources.ResourceManager.GetString("11454", Converter.CultureInfo) & FormatDecimalValue(_thirdTextBox.EditValue) & My.Resources.ResourceManager.GetString("11762", Converter.CultureInfo) & _secondSpinner.EditValue & My.Resources.ResourceManager.GetString("11763", Converter.CultureInfo) & FormatRecordId(_selectedFiles(ff)) & My.Resources.ResourceManager.GetString("5181", Converter.CultureInfo))
                 Next
                 If tex.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().lue = True
-                ServiceRegistry.GetSlot104().lut(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().luk(SourcePaths)
-                ServiceRegistry.GetSlot104().lue = False
+                ServiceRegistry.GetSlot104().IsReloading = True
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSlot104().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

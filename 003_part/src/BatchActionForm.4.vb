@@ -19,20 +19,20 @@ Partial Public Class BatchActionForm
                 Dim scripts As List(Of String) = New List(Of String)
                 '???????? ????? ????????? ???????
                 Dim table As DataTable = DataAccess2.FillDataTable("select ?????????????,????????????? from " & DataAccess.BuildQualifiedPath("????_??????_????????_???????", "SchemaName") & " where ??????_?????????='" & AppHelper.EscapeQuotes(SourcePaths) & "'", "gp")
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
                 ' With zero rows the loop is skipped, but the reload and the count alert of 0
                 ' still run.
-                GetProgressBar().Properties.Maximum = table.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Maximum = table.Rows.Count
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 ' This total covers both passes, the first table and the second query, and it
                 ' counts whether or not scripts were queued.
                 Dim missingCount As Integer = 0
-                GridHelper.BindNoteColumn(GetLogGridControl(), GetLogGridView(), False)
+                GridHelper.BindNoteColumn(_dataGrid, _dataGridView, False)
                 For Each row As DataRow In table.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     ' DoEvents lets the bar repaint during the loop. Other events on this form can
                     ' run before the next row is processed.
                     Application.DoEvents()
@@ -42,39 +42,39 @@ Partial Public Class BatchActionForm
                     If row.Item("?????????????").ToString.Length > 0 Then
                         If File.Exists(row.Item("?????????????")) = False Then
                             missingCount += 1
-                            GridHelper.AddTimestampedLogRow(String.Format(Translate("???????? '{0}' ??? ?? ???????..."), row.Item("?????????????")), GetLogGridView(), Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(String.Format(Translate("???????? '{0}' ??? ?? ???????..."), row.Item("?????????????")), _dataGridView, Nothing, String.Empty, False)
                             ' A ticked CheckEdit1 means the run only reports. Missing files are
                             ' logged and counted either way, but a script is queued only when the
                             ' box is clear.
-                            If GetCheckEdit1().Checked = False Then
+                            If _fourthCheckBox.Checked = False Then
                                 scripts.Add("'File','TradeOut','Pelatis','" & AppHelper.EscapeQuotes(row.Item("?????????????").ToString) & "'")
                             End If
                         End If
                     End If
                 Next
                 ' ???????? ????? ????????? ??????????
-                ControlTypeName = "select ???????????.???????????? as '?????????????',???????????????????????.??????? as '????????????????????' from " & DataAccess.BuildQualifiedPath("???????????", "SchemaName") &
+                DataAccess.ControlTypeName = "select ???????????.???????????? as '?????????????',???????????????????????.??????? as '????????????????????' from " & DataAccess.BuildQualifiedPath("???????????", "SchemaName") &
                 ",??????????????????????? where ???????????.?????????????=???????????????????????.???????????? and ???????????????????????.??????????='" & AppHelper.EscapeQuotes(SourcePaths) & "'"
-                table = DataAccess2.FillDataTable(ControlTypeName, "gp")
+                table = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "gp")
                 ' The bar restarts at zero for the second query, so each pass shows its own
                 ' progress.
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = table.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = table.Rows.Count
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 For Each row As DataRow In table.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
                     If row.Item("?????????????").ToString.Length > 0 Then
                         If File.Exists(row.Item("?????????????")) = False Then
                             missingCount += 1
-                            GridHelper.AddTimestampedLogRow(String.Format(Translate("???????? '{0}' ??? ?? ???????..."), row.Item("?????????????")), GetLogGridView(), Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(String.Format(Translate("???????? '{0}' ??? ?? ???????..."), row.Item("?????????????")), _dataGridView, Nothing, String.Empty, False)
                             ' This follows the same CheckEdit1 rule as the first pass. Here,
                             ' though, the script carries the row's second column instead of the
                             ' missing path.
-                            If GetCheckEdit1().Checked = False Then
+                            If _fourthCheckBox.Checked = False Then
                                 scripts.Add("'File','Progpar','FromProgFilesPar','" & AppHelper.EscapeQuotes(row.Item("????????????????????").ToString) & "'")
                             End If
                         End If
@@ -82,13 +82,13 @@ Partial Public Class BatchActionForm
                 Next
                 ' The batch runner is called only when at least one script was queued.
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ' The reload runs after every confirmed run, even when nothing was queued, so the
                 ' list always reflects SourcePaths again.
                 ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                 ServiceRegistry.GetSlot104().IsReloading = False
                 GridHelper.ShowErrorAlert(String.Format(Translate("????? ??????? {0} ??????."), missingCount), 5000)
             End If
@@ -104,10 +104,10 @@ Partial Public Class BatchActionForm
     ''' </summary>
     Private Sub UpdateCheckBoxText(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If GetCheckEdit1().Checked Then
-                GetCheckEdit1().Text = Translate("????????? ??????????")
+            If _fourthCheckBox.Checked Then
+                _fourthCheckBox.Text = Translate("????????? ??????????")
             Else
-                GetCheckEdit1().Text = Translate("????????????? ??????????")
+                _fourthCheckBox.Text = Translate("????????????? ??????????")
             End If
         Catch ex As Exception
         End Try
@@ -119,7 +119,7 @@ Partial Public Class BatchActionForm
         Try
             ' At least one of CheckEdit3 and CheckEdit2 must be ticked. If both are ticked, every
             ' selected item gets two scripts, so 5 items produce 10.
-            If GetCheckEdit3().Checked = False And GetCheckEdit2().Checked = False Then
+            If _fifthCheckBox.Checked = False And _sixthCheckBox.Checked = False Then
                 XtraMessageBox.Show(Translate("??? ???? ??????? ????????????!!!" & vbNewLine &
                                             "??? ?? ??? ??? ?????????!!!!"), Translate("????????????????!!!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
@@ -127,31 +127,31 @@ Partial Public Class BatchActionForm
                                            "????? ?? ???? ????? ?????????!!!"), Translate("?????????? ????????? ??????????"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     Dim index As Integer
                     Dim scripts As List(Of String) = New List(Of String)
-                    GetProgressBar().Properties.Step = 1
-                    GetProgressBar().Properties.PercentView = True
+                    _progressBar.Properties.Step = 1
+                    _progressBar.Properties.PercentView = True
                     ' If _selectedFiles is Nothing, this throws and the Catch shows the message.
                     ' If it is empty, the loop never runs, no script is sent, and the reload still
                     ' happens.
-                    GetProgressBar().Properties.Maximum = Me._selectedFiles.Length
-                    GetProgressBar().Properties.Minimum = 0
-                    GetProgressBar().EditValue = 0
+                    _progressBar.Properties.Maximum = Me._selectedFiles.Length
+                    _progressBar.Properties.Minimum = 0
+                    _progressBar.EditValue = 0
                     For index = 0 To Me._selectedFiles.Length - 1
-                        GetProgressBar().PerformStep()
-                        GetProgressBar().Update()
+                        _progressBar.PerformStep()
+                        _progressBar.Update()
                         Application.DoEvents()
-                        If GetCheckEdit3().Checked Then
+                        If _fifthCheckBox.Checked Then
                             scripts.Add("Not Completed Order,Pelatis,'" & AppHelper.EscapeQuotes(Me._selectedFiles(index)) & "'")
                         End If
-                        If GetCheckEdit2().Checked Then
+                        If _sixthCheckBox.Checked Then
                             scripts.Add("Canceled Order,Pelatis,'" & AppHelper.EscapeQuotes(Me._selectedFiles(index)) & "'")
                         End If
                     Next
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
                     ServiceRegistry.GetSlot104().IsReloading = True
-                    ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                    ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                     ServiceRegistry.GetSlot104().IsReloading = False
                 End If
             End If
@@ -173,17 +173,17 @@ Partial Public Class BatchActionForm
                 Dim scripts As List(Of String) = New List(Of String)
                 '???????? ????? ????????? ???????
                 Dim table As DataTable = DataAccess2.FillDataTable("select ?????????????,?????????????????,????????????? from " & DataAccess.BuildQualifiedPath("????_??????_????????_???????", "SchemaName") & " where ??????_?????????='" & AppHelper.EscapeQuotes(SourcePaths) & "'", "gp")
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
-                GetProgressBar().Properties.Maximum = table.Rows.Count
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
+                _progressBar.Properties.Maximum = table.Rows.Count
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 Dim changedCount As Integer = 0
-                GridHelper.BindNoteColumn(GetLogGridControl(), GetLogGridView(), False)
+                GridHelper.BindNoteColumn(_dataGrid, _dataGridView, False)
                 Dim oldName As String
                 For Each row As DataRow In table.Rows
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
                     ' The cell value is converted to String here. A DBNull value throws
                     ' InvalidCastException, which ends the whole run in the Catch before any
@@ -193,29 +193,29 @@ Partial Public Class BatchActionForm
                     ' The order matters: spaces are cleaned first, then the extension is appended,
                     ' then the name is upper-cased. With CheckEdit6 and CheckEdit8 both ticked,
                     ' "report" plus "pdf" becomes "REPORT.PDF", extension included.
-                    If GetCheckEdit7().Checked Then
+                    If _tenthCheckBox.Checked Then
                         newName = AppHelper.ReplaceDoubleSpaces(oldName)
                     End If
-                    If GetCheckEdit6().Checked Then
+                    If _seventhCheckBox.Checked Then
                         newName = newName & "." & row.Item("?????????????????")
                     End If
-                    If GetCheckEdit8().Checked Then
+                    If _eighthCheckBox.Checked Then
                         newName = newName.ToUpper()
                     End If
                     ' Only rows whose name actually changed are queued, logged and counted.
                     If oldName <> newName Then
                         changedCount += 1
                         scripts.Add("'File','TradeOut',Case when " & If(IsDirty, "'Excel'", "'Pdf'") & ",'" & AppHelper.EscapeQuotes(newName) & "','" & AppHelper.EscapeQuotes(row.Item("????????????????????").ToString) & "'")
-                        GridHelper.AddTimestampedLogRow(String.Format(Translate("???????? '{0}' ??? ?? ???????..."), newName), GetLogGridView(), Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(String.Format(Translate("???????? '{0}' ??? ?? ???????..."), newName), _dataGridView, Nothing, String.Empty, False)
                     End If
                 Next
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                 ServiceRegistry.GetSlot104().IsReloading = False
                 GridHelper.ShowErrorAlert(String.Format(Translate("????? ??????? {0} ??????."), changedCount), 5000)
             End If
@@ -228,7 +228,7 @@ Partial Public Class BatchActionForm
         Try
             ' At least one of CheckEdit3 and CheckEdit2 must be ticked. If both are ticked, every
             ' selected item gets two scripts, so 5 items produce 10.
-            If GetCheckEdit3().Checked = False And GetCheckEdit2().Checked = False Then
+            If _fifthCheckBox.Checked = False And _sixthCheckBox.Checked = False Then
                 XtraMessageBox.Show(Translate("??? ???? ??????? ???????????!!!" & vbNewLine &
                                             "??? ?? ??? ??? ?????????!!!!"), Translate("????????????????!!!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
@@ -236,31 +236,31 @@ Partial Public Class BatchActionForm
                                            "????? ?? ???? ????? ?????????!!!"), Translate("?????????? ????????? ??????????"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     Dim index As Integer
                     Dim scripts As List(Of String) = New List(Of String)
-                    GetProgressBar().Properties.Step = 1
-                    GetProgressBar().Properties.PercentView = True
+                    _progressBar.Properties.Step = 1
+                    _progressBar.Properties.PercentView = True
                     ' If _selectedFiles is Nothing, this throws and the Catch shows the message.
                     ' If it is empty, the loop never runs, no script is sent, and the reload still
                     ' happens.
-                    GetProgressBar().Properties.Maximum = Me._selectedFiles.Length
-                    GetProgressBar().Properties.Minimum = 0
-                    GetProgressBar().EditValue = 0
+                    _progressBar.Properties.Maximum = Me._selectedFiles.Length
+                    _progressBar.Properties.Minimum = 0
+                    _progressBar.EditValue = 0
                     For index = 0 To Me._selectedFiles.Length - 1
-                        GetProgressBar().PerformStep()
-                        GetProgressBar().Update()
+                        _progressBar.PerformStep()
+                        _progressBar.Update()
                         Application.DoEvents()
-                        If GetCheckEdit3().Checked Then
+                        If _fifthCheckBox.Checked Then
                             scripts.Add("Not Completed Order,Pelatis,'" & AppHelper.EscapeQuotes(Me._selectedFiles(index)) & "'")
                         End If
-                        If GetCheckEdit2().Checked Then
+                        If _sixthCheckBox.Checked Then
                             scripts.Add("Canceled Order,Pelatis,'" & AppHelper.EscapeQuotes(Me._selectedFiles(index)) & "'")
                         End If
                     Next
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
                     ServiceRegistry.GetSlot104().IsReloading = True
-                    ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                    ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                     ServiceRegistry.GetSlot104().IsReloading = False
                 End If
             End If
@@ -273,7 +273,7 @@ Partial Public Class BatchActionForm
 
     Private Sub FormatPathText(ByVal sender As Object, ByVal e As EventArgs)
         'Show Folder
-        GetTextEdit1().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit1().Text)
+        _fifthTextBox.Text = AppHelper.BrowseForFolderUntilValid(_fifthTextBox.Text)
     End Sub
 
     Private Sub MatchFolderFiles(ByVal sender As Object, ByVal e As EventArgs)
@@ -282,9 +282,9 @@ Partial Public Class BatchActionForm
             ' This searches every subfolder for names that start with FINAL and end in .pdf. A
             ' blank or missing folder throws here and ends up in the Catch. With a three-letter
             ' extension, Windows also matches longer extensions that begin with "pdf".
-            Dim folderFiles() As String = Directory.GetFiles(GetTextEdit1().Text, "FINAL*.pdf", SearchOption.AllDirectories)
+            Dim folderFiles() As String = Directory.GetFiles(_fifthTextBox.Text, "FINAL*.pdf", SearchOption.AllDirectories)
             If folderFiles.Length = 0 Then
-                XtraMessageBox.Show(String.Format(Translate("??? ?????? ??????? FINAL PDF ??? {0}!"), GetTextEdit1().Text), Translate("????????????????!!!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                XtraMessageBox.Show(String.Format(Translate("??? ?????? ??????? FINAL PDF ??? {0}!"), _fifthTextBox.Text), Translate("????????????????!!!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
                 ' Only Yes proceeds. Finding no FINAL files at all stops the run before this
                 ' question is asked.
@@ -299,16 +299,16 @@ Partial Public Class BatchActionForm
                     ' message before any script is queued.
                     table.PrimaryKey = {table.Columns("????????????")}
                     Dim foundRow As DataRow
-                    GetProgressBar().Properties.Step = 1
-                    GetProgressBar().Properties.PercentView = True
-                    GetProgressBar().Properties.Maximum = table.Rows.Count
-                    GetProgressBar().Properties.Minimum = 0
-                    GetProgressBar().EditValue = 0
+                    _progressBar.Properties.Step = 1
+                    _progressBar.Properties.PercentView = True
+                    _progressBar.Properties.Maximum = table.Rows.Count
+                    _progressBar.Properties.Minimum = 0
+                    _progressBar.EditValue = 0
                     Dim foundCount As Integer = 0
-                    GridHelper.BindNoteColumn(GetLogGridControl(), GetLogGridView(), False)
+                    GridHelper.BindNoteColumn(_dataGrid, _dataGridView, False)
                     For Each filePath As String In folderFiles
-                        GetProgressBar().PerformStep()
-                        GetProgressBar().Update()
+                        _progressBar.PerformStep()
+                        _progressBar.Update()
                         Application.DoEvents()
                         ' Matching is by file name without the extension, so "FINAL_7.pdf" looks
                         ' up the key "FINAL_7". DataTable.CaseSensitive defaults to False, so the
@@ -318,24 +318,24 @@ Partial Public Class BatchActionForm
                         ' logged as not registered.
                         foundRow = table.Rows.Find(fileName)
                         If foundRow Is Nothing Then
-                            GridHelper.AddTimestampedLogRow(String.Format(Translate("Not register {0}"), filePath), GetLogGridView(), Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(String.Format(Translate("Not register {0}"), filePath), _dataGridView, Nothing, String.Empty, False)
                         Else
                             ' A file listed by GetFiles may have been moved or deleted since, so
                             ' it is checked again before it is queued.
                             If File.Exists(filePath) Then
                                 foundCount += 1
                                 scripts.Add("'File','TradeOut','Pelatis','" & AppHelper.EscapeQuotes(filePath) & "','" & AppHelper.EscapeQuotes(foundRow.Item("?????").ToString) & "'")
-                                GridHelper.AddTimestampedLogRow(String.Format(Translate("??????? {0} ?? ????????? ?? ?????????? ? ????? ??????."), filePath), GetLogGridView(), Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow(String.Format(Translate("??????? {0} ?? ????????? ?? ?????????? ? ????? ??????."), filePath), _dataGridView, Nothing, String.Empty, False)
                                 Exit For
                             End If
                         End If
                     Next
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
                     ServiceRegistry.GetSlot104().IsReloading = True
-                    ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                    ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                     ServiceRegistry.GetSlot104().IsReloading = False
                     GridHelper.ShowErrorAlert(String.Format(Translate("????? ??????? {0} ??????."), foundCount), 5000)
                 End If
@@ -367,7 +367,7 @@ Partial Public Class BatchActionForm
         Try
             ' The /select switch opens the parent folder with this path highlighted. Any failure
             ' to start Explorer is ignored.
-            System.Diagnostics.Process.Start("explorer.exe", String.Format("/select,{0}", GetTextEdit1().Text))
+            System.Diagnostics.Process.Start("explorer.exe", String.Format("/select,{0}", _fifthTextBox.Text))
         Catch
         End Try
     End Sub
@@ -377,10 +377,10 @@ Partial Public Class BatchActionForm
     ''' The caption follows the checked state.
     ''' </summary>
     Private Sub UpdateOptionText(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckEdit9().Checked Then
-            GetCheckEdit9().Text = Translate("?? ???? ?????????")
+        If _ninthCheckBox.Checked Then
+            _ninthCheckBox.Text = Translate("?? ???? ?????????")
         Else
-            GetCheckEdit9().Text = Translate("??? ?? ???? ?????????")
+            _ninthCheckBox.Text = Translate("??? ?? ???? ?????????")
         End If
     End Sub
 
@@ -394,26 +394,26 @@ Partial Public Class BatchActionForm
             If XtraMessageBox.Show(Translate("??????? ??? ??????? ?????? ????? ??????? ??? ???????????? ??? ??? ?????????" & vbNewLine &
                                            "?? ???? ????? ?????????!!!"), Translate("?????????? ????????? ??????????"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim scripts As List(Of String) = New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
                 ' If _selectedFiles is Nothing, this throws and the Catch shows the message. If it
                 ' is empty, nothing is queued, but the list is still reloaded.
-                GetProgressBar().Properties.Maximum = Me._selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Maximum = Me._selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 Dim index As Integer
                 For index = 0 To Me._selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
                     scripts.Add("'Register','Pelatis','" & AppHelper.EscapeQuotes(Me._selectedFiles(index)) & "'")
                 Next
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                 ServiceRegistry.GetSlot104().IsReloading = False
             End If
         Catch ex As Exception
@@ -430,26 +430,26 @@ Partial Public Class BatchActionForm
             If XtraMessageBox.Show(Translate("??????? ??? ??????? ?????? ????? ??????? ??? ???????????? ??? ??? ?????????" & vbNewLine &
                                            "?? ???? ????? ?????????!!!"), Translate("?????????? ????????? ??????????"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim scripts As List(Of String) = New List(Of String)
-                GetProgressBar().Properties.Step = 1
-                GetProgressBar().Properties.PercentView = True
+                _progressBar.Properties.Step = 1
+                _progressBar.Properties.PercentView = True
                 ' If _selectedFiles is Nothing, this throws and the Catch shows the message. If it
                 ' is empty, nothing is queued, but the list is still reloaded.
-                GetProgressBar().Properties.Maximum = Me._selectedFiles.Length
-                GetProgressBar().Properties.Minimum = 0
-                GetProgressBar().EditValue = 0
+                _progressBar.Properties.Maximum = Me._selectedFiles.Length
+                _progressBar.Properties.Minimum = 0
+                _progressBar.EditValue = 0
                 Dim index As Integer
                 For index = 0 To Me._selectedFiles.Length - 1
-                    GetProgressBar().PerformStep()
-                    GetProgressBar().Update()
+                    _progressBar.PerformStep()
+                    _progressBar.Update()
                     Application.DoEvents()
                     scripts.Add("Cancel Order,Pelatis,'" & AppHelper.EscapeQuotes(Me._selectedFiles(index)) & "'")
                 Next
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar(), 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshItem_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().LoadEntries(SourcePaths)
+                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
                 ServiceRegistry.GetSlot104().IsReloading = False
             End If
         Catch ex As Exception

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Return id
             End If
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, GetListGridView, fieldCaption, GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144101318)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, ListGridView, fieldCaption, ListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144101318)
 
             command.CommandText = DataAccess.ControlTypeName
 
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Return id
             End If
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, GetListGridView, fieldCaption, GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144101318)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, ListGridView, fieldCaption, ListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144101318)
 
             command.CommandText = DataAccess.ControlTypeName
 
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Return CallerVerifier.GetString2(-1144224437)
             End If
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144066343) & parentField & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, GetListGridView, fieldCaption, GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144016215) & AppHelper.EscapeQuotes(parentId) & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144066343) & parentField & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, ListGridView, fieldCaption, ListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144016215) & AppHelper.EscapeQuotes(parentId) & CallerVerifier.GetString2(-1144100262)
 
             command.CommandText = DataAccess.ControlTypeName
 
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Return CallerVerifier.GetString2(-1144224437)
             End If
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144066343) & parentField & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, GetListGridView, fieldCaption, GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144016215) & AppHelper.EscapeQuotes(parentId) & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & fieldName & CallerVerifier.GetString2(-1144066343) & parentField & CallerVerifier.GetString2(-1144461203) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(value, maxLength, ListGridView, fieldCaption, ListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowLabel)) & CallerVerifier.GetString2(-1144016215) & AppHelper.EscapeQuotes(parentId) & CallerVerifier.GetString2(-1144100262)
 
             command.CommandText = DataAccess.ControlTypeName
 
@@ -153,8 +153,8 @@ Partial Public NotInheritable Class BatchImportForm2
                 Me.Close()
             End If
 
-            FirstLookUp.Tag = CallerVerifier.GetString2(-1144910145) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144910256), "", False) & CallerVerifier.GetString2(-1144910297)
-            GridHelper.BindLookUpFromFile(FirstLookUp, FirstLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118279), "", False, 12)
+            ThirdLookUp.Tag = CallerVerifier.GetString2(-1144910145) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144910256), "", False) & CallerVerifier.GetString2(-1144910297)
+            GridHelper.BindLookUpFromFile(ThirdLookUp, ThirdLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118279), "", False, 12)
 
             SecondLookUp.Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
             GridHelper.BindLookUpFromFile(SecondLookUp, SecondLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
@@ -207,9 +207,9 @@ Partial Public NotInheritable Class BatchImportForm2
 
             _controlsToLock.Add(TwentyThirdTextBox)
 
-            _controlsToLock.Add(GetFilterEdit)
+            _controlsToLock.Add(FilterEdit)
 
-            _controlsToLock.Add(GetRemarksEdit)
+            _controlsToLock.Add(RemarksEdit)
 
         Catch ex As Exception
             Call GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class BatchImportForm2
     End Sub
 
     Private Sub OnEnableToggled(sender As Object, e As EventArgs)
-        FirstGroup.Enabled = FirstCheckBox.Checked
+        ThirdGroup.Enabled = MainCheckBox.Checked
     End Sub
 
     Private Sub OnClearValues(sender As Object, e As EventArgs)

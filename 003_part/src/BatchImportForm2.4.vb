@@ -147,7 +147,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144339952))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(OtherLookUp, False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(ThirdLookUp, False))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563052))
                     ' CStr of a Boolean writes "True" or "False".
-                    writer.WriteString(CStr(FirstCheckBox.Checked))
+                    writer.WriteString(CStr(MainCheckBox.Checked))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -341,7 +341,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563422))
-                    writer.WriteString(CStr(ThirtySixthTextBox.EditValue))
+                    writer.WriteString(CStr(ExtraEdit.EditValue))
                     writer.WriteEndElement()
                 Catch ex As Exception
                 End Try
@@ -384,6 +384,6 @@ Partial Public NotInheritable Class BatchImportForm2
     ''' It ignores sender and e and always calls LoadData with False.
     ''' </summary>
     Private Sub HandleButtonClick(sender As System.Object, e As System.EventArgs)
-        LoadData(False)
+        LoadSettingsFromXml(False)
     End Sub
 End Class

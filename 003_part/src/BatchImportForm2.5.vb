@@ -112,7 +112,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.FourthLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144339952)).Value)
+                Me.ThirdLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144339952)).Value)
             Catch
             End Try
 
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.GetEmailEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563843)).Value
+                Me.EmailEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563843)).Value
             Catch
             End Try
 
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.GetPhoneEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563864)).Value
+                Me.PhoneEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563864)).Value
 
             Catch
             End Try
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.GetNameEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563785)).Value
+                Me.NameEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563785)).Value
             Catch
             End Try
 
@@ -182,7 +182,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.GetRemarksEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143512358)).Value
+                Me.RemarksEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143512358)).Value
             Catch
             End Try
 
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.FourthCheckBox.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143563052)).Value)
+                Me.MainCheckBox.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143563052)).Value)
             Catch
 
             End Try
@@ -243,12 +243,12 @@ Partial Public NotInheritable Class BatchImportForm2
 
             End Try
             Try
-                Me.ThirtySixthTextBox.EditValue = root.Element(CallerVerifier.GetString2(-1143563018)).Value
+                Me.TwentySixthTextBox.EditValue = root.Element(CallerVerifier.GetString2(-1143563018)).Value
             Catch
 
             End Try
             Try
-                Me.GetReferenceEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563406)).Value
+                Me.ReferenceEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563406)).Value
             Catch
             End Try
             Try
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.ThirtySeventhTextBox.EditValue = root.Element(CallerVerifier.GetString2(-1143563422)).Value
+                Me.ExtraEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563422)).Value
             Catch
             End Try
 
@@ -267,11 +267,11 @@ Partial Public NotInheritable Class BatchImportForm2
             End Try
 
             Try
-                Me.GetNoteEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563362)).Value
+                Me.NoteEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143563362)).Value
             Catch
             End Try
             Try
-                Me.GetFilterEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143564250)).Value
+                Me.FilterEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143564250)).Value
             Catch
             End Try
 
@@ -371,15 +371,15 @@ Partial Public NotInheritable Class BatchImportForm2
 
                 obj.Close()
 
-                Me.GetItemsGrid.BeginUpdate()
+                Me.ItemsGrid.BeginUpdate()
                 Try
                     ' Clearing the view's columns before rebinding makes it build columns from the
                     ' new table's schema instead of keeping the previous layout.
-                    Me.GetItemsGridView.Columns.Clear()
-                    Me.GetItemsGrid.DataSource = Nothing
-                    Me.GetItemsGrid.DataSource = dt
+                    Me.ItemsGridView.Columns.Clear()
+                    Me.ItemsGrid.DataSource = Nothing
+                    Me.ItemsGrid.DataSource = dt
                 Finally
-                    Me.GetItemsGrid.EndUpdate()
+                    Me.ItemsGrid.EndUpdate()
                 End Try
             End If
 
@@ -404,13 +404,13 @@ Partial Public NotInheritable Class BatchImportForm2
             ' table of the file is shown.
             dts.ReadXml(str, XmlReadMode.ReadSchema)
 
-            Me.GetItemsGrid.BeginUpdate()
+            Me.ItemsGrid.BeginUpdate()
             Try
-                Me.GetItemsGridView.Columns.Clear()
-                Me.GetItemsGrid.DataSource = Nothing
-                Me.GetItemsGrid.DataSource = dts.Tables(0)
+                Me.ItemsGridView.Columns.Clear()
+                Me.ItemsGrid.DataSource = Nothing
+                Me.ItemsGrid.DataSource = dts.Tables(0)
             Finally
-                Me.GetItemsGrid.EndUpdate()
+                Me.ItemsGrid.EndUpdate()
             End Try
 
 
@@ -431,7 +431,7 @@ Partial Public NotInheritable Class BatchImportForm2
             ' The cast expects the grid to be bound to a DataTable, as both load paths bind one.
             ' With no data bound, dt is Nothing and WriteXml throws, which the handler below
             ' reports.
-            Dim dt As System.Data.DataTable = CType(Me.GetItemsGrid.DataSource, System.Data.DataTable)
+            Dim dt As System.Data.DataTable = CType(Me.ItemsGrid.DataSource, System.Data.DataTable)
             ' WriteSchema stores the column definitions with the rows, so LoadXmlFile can rebuild
             ' the same columns.
             dt.WriteXml(str, XmlWriteMode.WriteSchema)
@@ -445,14 +445,14 @@ Partial Public NotInheritable Class BatchImportForm2
 
     Private Sub DeleteSelectedRows(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        GridHelper.DeleteSelectedRows(Me.GetItemsGridView)
+        GridHelper.DeleteSelectedRows(Me.ItemsGridView)
 
     End Sub
 
     Private Sub OnItemsGridKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' The Delete key uses the same routine as the delete command, so both remove the same
         ' selected rows.
-        If e.KeyCode = Keys.Delete Then GridHelper.DeleteSelectedRows(Me.GetItemsGridView)
+        If e.KeyCode = Keys.Delete Then GridHelper.DeleteSelectedRows(Me.ItemsGridView)
     End Sub
 
     Private Sub ClearGridSelection(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -468,12 +468,12 @@ Partial Public NotInheritable Class BatchImportForm2
     ''' </summary>
     Private Sub ResetForm(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        GridHelper.BindNoteColumn(Me.GetListGrid, Me.GetListGridView, False)
-        Me.GetListTab.Text = (TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)))
+        GridHelper.BindNoteColumn(Me.ListGrid, Me.ListGridView, False)
+        Me.ListTab.Text = (TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)))
     End Sub
 
     Private Sub ExportData(ByVal sender As Object, ByVal e As System.EventArgs)
-        GridHelper.ExportGridToFile(Me.GetListGridView, Me.MainProgressBar, Me.TwentySeventhLabel, False, String.Empty, False)
+        GridHelper.ExportGridToFile(Me.ListGridView, Me.MainProgressBar, Me.TwentySeventhLabel, False, String.Empty, False)
     End Sub
 
     Private Sub SaveXmlClick(ByVal sender As Object, ByVal e As System.EventArgs)

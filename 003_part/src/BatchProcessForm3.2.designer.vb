@@ -1,9 +1,9 @@
 Partial Class BatchProcessForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _startDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _startDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _endDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _endDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _periodLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _periodLookup As DevExpress.XtraEditors.LookUpEdit
@@ -14,7 +14,6 @@ Partial Class BatchProcessForm3
     Friend WithEvents _periodNoteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _periodApplyButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _periodHintLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _optionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _optionsLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _optionsButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _optionsCaption As Label
@@ -42,10 +41,9 @@ Partial Class BatchProcessForm3
     Friend WithEvents _historyDetailGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _historyDetailButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _exportGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _exportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _recordsGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _recordsView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ReportGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents ReportGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridContextMenu As ContextMenuStrip
     Friend WithEvents _gridCopyMenuItem As ToolStripMenuItem
     Friend WithEvents _gridPasteMenuItem As ToolStripMenuItem

@@ -3,7 +3,6 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class BatchProcessForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents gridDetailClearButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents footerTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents footerGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents footerCheck As DevExpress.XtraEditors.CheckEdit
@@ -61,7 +60,7 @@ Partial Public NotInheritable Class BatchProcessForm3
             footerTextLookup.Tag = CallerVerifier.GetString2(-1144310755) + TranslationModule.Translate(CallerVerifier.GetString2(-1143200879)) + CallerVerifier.GetString2(-1143201231) + TranslationModule.Translate(CallerVerifier.GetString2(-1143200908)) + CallerVerifier.GetString2(-1144944424)
             GridHelper.BindLookUpFromFile(footerTextLookup, footerTextLookup.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144462122), String.Empty, False, 12)
             footerTextLookup.EditValue = 0
-            GetTitleText.Text = DatabaseHelper.DateIn
+            TitleText.Text = DatabaseHelper.DateIn
             GridHelper.BindLookUpTable(DatabaseLookUp, RemoteSync.LoadSortedTree(CallerVerifier.GetString2(-1143200963), String.Empty), CallerVerifier.GetString2(-1144428399), CallerVerifier.GetString2(-1143200963), CallerVerifier.GetString2(-1143201004), False, 12)
 
             RecipientLookUp.Tag = CallerVerifier.GetString2(-1143200513)
@@ -86,26 +85,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             GridHelper.ApplyNumericMask(prd_grant2, 4, 4)
             footerLookup.Tag = CallerVerifier.GetString2(-1143199587)
             GridHelper.BindLookUpFromFile(footerLookup, footerLookup.Tag, CallerVerifier.GetString2(-1144427983), CallerVerifier.GetString2(-1143199720), String.Empty, False, 12)
-            GetCategoryLookUp.Tag = CallerVerifier.GetString2(-1143199251)
-            GridHelper.BindLookUpFromFile(GetCategoryLookUp, GetCategoryLookUp.Tag, CallerVerifier.GetString2(-1144426837), CallerVerifier.GetString2(-1143192962), String.Empty, False, 12)
-            GetCategoryLookUp.EditValue = 1
+            CategoryLookUp.Tag = CallerVerifier.GetString2(-1143199251)
+            GridHelper.BindLookUpFromFile(CategoryLookUp, CategoryLookUp.Tag, CallerVerifier.GetString2(-1144426837), CallerVerifier.GetString2(-1143192962), String.Empty, False, 12)
+            CategoryLookUp.EditValue = 1
             TxtAmount_Debt.EditValue = 0.00
             GridHelper.ApplyNumericMask(TxtAmount_Debt, 2, 2)
-            GetToDateEdit.DateTime = Now
+            ToDateEdit.DateTime = Now
             ExpiryDateEdit.DateTime = Now
-            GetNameText.EditValue = 0
-            GetCountSpin.EditValue = 0
+            NameText.EditValue = 0
+            CountSpin.EditValue = 0
 
-            ' This uses the same Tag and columns as GetCategoryLookUp, so both lists show the same
+            ' This uses the same Tag and columns as CategoryLookUp, so both lists show the same
             ' items and both start at 1.
-            GetRegionLookUp.Tag = CallerVerifier.GetString2(-1143199251)
-            GridHelper.BindLookUpFromFile(GetRegionLookUp, GetRegionLookUp.Tag, CallerVerifier.GetString2(-1144426837), CallerVerifier.GetString2(-1143192962), String.Empty, False, 12)
-            GetRegionLookUp.EditValue = 1
-            GetSearchText.EditValue = 0.00
-            GridHelper.ApplyNumericMask(GetSearchText, 2, 2)
-            dtg_startDate2.DateTime = Now
-            GetStartDateEdit.DateTime = Now
-            GetLimitSpin.EditValue = 0
+            RegionLookUp.Tag = CallerVerifier.GetString2(-1143199251)
+            GridHelper.BindLookUpFromFile(RegionLookUp, RegionLookUp.Tag, CallerVerifier.GetString2(-1144426837), CallerVerifier.GetString2(-1143192962), String.Empty, False, 12)
+            RegionLookUp.EditValue = 1
+            SearchText.EditValue = 0.00
+            GridHelper.ApplyNumericMask(SearchText, 2, 2)
+            EndDateEdit.DateTime = Now
+            StartDateEdit.DateTime = Now
+            LimitSpin.EditValue = 0
             footerLookup.EditValue = 1
         Catch ex As Exception
             ' If any step fails, every control after it keeps its designer value.
@@ -155,18 +154,18 @@ Partial Public NotInheritable Class BatchProcessForm3
             ' default, so pressing Enter does not start the batch.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim Sqlstring As New List(Of String)
-                ProgressBarControl5.Properties.Step = 1
-                ProgressBarControl5.Properties.PercentView = True
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
                 ' One step per record, so the bar fills as the statements are built. With 4 ids,
                 ' each step adds 25%.
-                ProgressBarControl5.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl5.Properties.Minimum = 0
-                ProgressBarControl5.EditValue = 0
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 ' One statement is built for each id, so a duplicated id in ContextName is written
                 ' twice.
                 For i As Integer = 0 To SelectedItems.Length - 1 Step +1
-                    ProgressBarControl5.PerformStep()
-                    ProgressBarControl5.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     ' This lets the form repaint during the loop, and it also handles other
                     ' pending input while the loop runs.
                     Application.DoEvents()
@@ -178,16 +177,16 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ' SelectedItems always has at least one element after a successful load, so this
                 ' check only matters if the list is left empty.
                 If Sqlstring.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, Sqlstring, 30, ProgressBarControl5, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, Sqlstring, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ' IsReloading is set only around the refresh and reselect. It is cleared only if
                 ' both calls return without throwing.
-                ServiceRegistry.GetSlot67().IsReloading = True
-                ServiceRegistry.GetSlot67().SimpleButton2_Click(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
                 ' Reselection uses the original comma-separated string, not the split array, so
                 ' the caller sees the same ids the form was opened with.
-                ServiceRegistry.GetSlot67().SelectRowsByIds(ContextName)
-                ServiceRegistry.GetSlot67().IsReloading = False
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -6,15 +6,15 @@ Partial Public NotInheritable Class BatchProcessForm3
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                 Me._filterText = CallerVerifier.GetString2(-1143198768)
                 Dim scripts As New List(Of String)
-                BatchProgressBar.Properties.Step = 1
-                BatchProgressBar.Properties.PercentView = True
-                BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                BatchProgressBar.Properties.Minimum = 0
-                BatchProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For I As Integer = 0 To SelectedItems.Length - 1
-                    BatchProgressBar.PerformStep()
-                    BatchProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
 
                     If DataAccess.IsLocalMode Then
@@ -27,13 +27,13 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().IsReloading = True
-                ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                ServiceRegistry.GetSlot67().IsReloading = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -45,15 +45,15 @@ Partial Public NotInheritable Class BatchProcessForm3
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
 
                 Dim scripts As New List(Of String)
-                BatchProgressBar.Properties.Step = 1
-                BatchProgressBar.Properties.PercentView = True
-                BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                BatchProgressBar.Properties.Minimum = 0
-                BatchProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For I As Integer = 0 To SelectedItems.Length - 1
-                    BatchProgressBar.PerformStep()
-                    BatchProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
 
                     scripts.Add(CallerVerifier.GetString2(-1143198596) & SelectedItems(I) & CallerVerifier.GetString2(-1143198670) & DatabaseLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
@@ -61,13 +61,13 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().IsReloading = True
-                ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                ServiceRegistry.GetSlot67().IsReloading = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -81,26 +81,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198301) & RecipientLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -115,26 +115,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198315) & SelectedItems(I) & CallerVerifier.GetString2(-1143198427) & RecipientLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -149,26 +149,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198436) & NotifyLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -183,26 +183,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198010) & ScheduleLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -217,26 +217,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198069) & ArchiveLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -251,26 +251,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198083) & LogLevelLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -285,26 +285,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    ProgressBar.Properties.Step = 1
+                    ProgressBar.Properties.PercentView = True
+                    ProgressBar.Properties.Maximum = SelectedItems.Length
+                    ProgressBar.Properties.Minimum = 0
+                    ProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198169) & SelectedItems(I) & CallerVerifier.GetString2(-1143197705) & NotifyLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().IsReloading = True
-                    ServiceRegistry.GetSlot67().RefreshItem_ItemClick(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().SelectContext(ContextName)
-                    ServiceRegistry.GetSlot67().IsReloading = False
+                    ServiceRegistry.GetSlot67().isModified = True
+                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetSlot67().isModified = False
                 End If
             End If
         Catch ex As Exception

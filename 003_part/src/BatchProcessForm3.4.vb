@@ -18,25 +18,25 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197779) & SelectedItems(i) & CallerVerifier.GetString2(-1143197832) & ScheduleLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -57,25 +57,25 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197870) & SelectedItems(i) & CallerVerifier.GetString2(-1143197470) & ArchiveLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -96,25 +96,25 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197479) & SelectedItems(i) & CallerVerifier.GetString2(-1143197591) & LogLevelLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -139,11 +139,11 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim columnName As String
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 LookupTable = DataAccess2.FillDataTable(CallerVerifier.GetString2(-1143197225), CallerVerifier.GetString2(-1144031639))
                 LookupTable.PrimaryKey = New DataColumn() {LookupTable.Columns(CallerVerifier.GetString2(-1144101327))}
                 columnName = String.Empty
@@ -156,8 +156,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 End If
                 Dim currentValue, newValue As Decimal
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     currentValue = SqlClauseBuilder.FindDecimalValue(LookupTable, columnName, CInt(SelectedItems(i)))
@@ -168,12 +168,12 @@ Partial Public NotInheritable Class BatchProcessForm3
                     X.Add(CallerVerifier.GetString2(-1143197405) & AppHelper.NormalizeDecimalPoint(CStr(newValue)) & CallerVerifier.GetString2(-1144825561) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -188,24 +188,24 @@ Partial Public NotInheritable Class BatchProcessForm3
                                                        MessageBoxDefaultButton.Button2)
             If sonuc = DialogResult.Yes Then
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197405) & ToInvariantDecimalText(ValueTextEdit.Text) & CallerVerifier.GetString2(-1144825561) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -220,24 +220,24 @@ Partial Public NotInheritable Class BatchProcessForm3
                                                        MessageBoxDefaultButton.Button2)
             If sonuc = DialogResult.Yes Then
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143196756) & ToInvariantDecimalText(UserTextBox.Text) & CallerVerifier.GetString2(-1143196820) & RatioEdit.EditValue & CallerVerifier.GetString2(-1144495107) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -246,11 +246,11 @@ Partial Public NotInheritable Class BatchProcessForm3
 
     Private Sub CalculateDateRangeAdjustments(sender As Object, e As EventArgs)
         Try
-            If DateDiff(DateInterval.Day, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime) < 0 Then
+            If DateDiff(DateInterval.Day, ToDateEdit.DateTime, ExpiryDateEdit.DateTime) < 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143196801)), "Uyarı")
                 Exit Sub
             End If
-            If GetNameText.EditValue = 0 Then
+            If NameText.EditValue = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143196566)), "Uyarı")
                 Exit Sub
             End If
@@ -266,33 +266,33 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 Dim query As String = CallerVerifier.GetString2(-1143196135)
                 LookupTable = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144031639))
                 LookupTable.PrimaryKey = New DataColumn() {LookupTable.Columns(CallerVerifier.GetString2(-1144101327))}
                 Dim currentValue, newValue As Decimal
                 Dim insertPrefix As String = CallerVerifier.GetString2(-1143195682)
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     currentValue = SqlClauseBuilder.FindDecimalValue(LookupTable, CallerVerifier.GetString2(-1143195820), CInt(SelectedItems(i)))
                     newValue = CDec(NewLateBinding.LateGet(Nothing, GetType(Math), CallerVerifier.GetString2(-1144112105), New Object() {currentValue + currentValue * PercentTextEdit.EditValue / 100, Convert.ToInt32(PortSpin.EditValue)}, Nothing, Nothing, Nothing))
-                    query = insertPrefix & SelectedItems(i) & CallerVerifier.GetString2(-1144066343) & GetCategoryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(GetNameText.EditValue)) & CallerVerifier.GetString2(-1144066343) & GetCountSpin.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(newValue)) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(GetToDateEdit.Text) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(ExpiryDateEdit.Text) & CallerVerifier.GetString2(-1144100262)
+                    query = insertPrefix & SelectedItems(i) & CallerVerifier.GetString2(-1144066343) & CategoryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(NameText.EditValue)) & CallerVerifier.GetString2(-1144066343) & CountSpin.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(newValue)) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(ToDateEdit.Text) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(ExpiryDateEdit.Text) & CallerVerifier.GetString2(-1144100262)
                     X.Add(query)
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -307,24 +307,24 @@ Partial Public NotInheritable Class BatchProcessForm3
                                                        MessageBoxDefaultButton.Button2)
             If sonuc = DialogResult.Yes Then
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143195503) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().KeepSelectedRow = True
-                ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().RestoreSelection(ContextName)
-                ServiceRegistry.GetSlot67().KeepSelectedRow = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -343,11 +343,11 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub UpdateDayCountOnStartChanged(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(GetApplyLabel, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime)
+        UpdateDayCountLabel(ApplyLabel, ToDateEdit.DateTime, ExpiryDateEdit.DateTime)
     End Sub
 
     Private Sub UpdateDayCountOnEndChanged(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(GetApplyLabel, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime)
+        UpdateDayCountLabel(ApplyLabel, ToDateEdit.DateTime, ExpiryDateEdit.DateTime)
     End Sub
 
 End Class

@@ -10,26 +10,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate("Apakah Anda yakin untuk Finalize Sisa berdasarkan Status ini?"), TranslationModule.Translate("Konfirmasi"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("lGI PTRx" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
 
             End If
         Catch ex As Exception
@@ -52,11 +52,11 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim i As Integer
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 Dim sql, filter As String
                 If CheckK.Checked Then filter = "" Else filter = ""
@@ -67,8 +67,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim rate, newRate As Decimal
                 Dim prefix As String = ""
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     rate = SqlClauseBuilder.FindDecimalValue(LookupTable, "", CInt(SelectedItems(i)))
@@ -77,13 +77,13 @@ Partial Public NotInheritable Class BatchProcessForm3
                     ListIP.Add(sql)
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -109,26 +109,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -140,26 +140,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -171,26 +171,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -207,11 +207,11 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 fileTable = DataAccess2.FillDataTable("" & DataAccess.BuildQualifiedPath("", "") & "" & ContextName & "')", "")
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = fileTable.Rows.Count
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = fileTable.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 filePath = String.Empty
                 extension = String.Empty
@@ -222,8 +222,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
 
                 For Each row As DataRow In fileTable.Rows
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If File.Exists(CStr(row(""))) Then
                         filePath = CStr(row(""))
@@ -247,10 +247,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(""), renamedCount), 5000)
             End If
         Catch ex As Exception
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class BatchProcessForm3
                 DataAccess.ControlTypeName = "" & DataAccess.BuildQualifiedPath("", "") & "" & ContextName & "')"
                 fileTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "")
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = fileTable.Rows.Count
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = fileTable.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 filePath = String.Empty
                 extension = String.Empty
@@ -284,8 +284,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
 
                 For Each row As DataRow In fileTable.Rows
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If File.Exists(CStr(row(""))) Then
                         filePath = CStr(row(""))
@@ -309,10 +309,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(""), renamedCount), 5000)
             End If
         Catch ex As Exception
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub ShowStatusNotice(sender As Object, e As EventArgs)
-        GridHelper.ExportGridToFile(ReportGridView, ProgressBarStockOpname, Nothing, False, String.Empty, False)
+        GridHelper.ExportGridToFile(ReportGridView, ProgressBar, Nothing, False, String.Empty, False)
     End Sub
 
     Private Sub DrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)

@@ -25,7 +25,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
-                GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
+                GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
                 For Each row As DataRow In tb.Rows
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
@@ -38,10 +38,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         ' queued for clearing like truly absent files.
                         If Not File.Exists(row("gambar_key1")) Then
                             xjml += 1
-                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Tidak bisa menemukan file untuk hapus : {0}"), row("gambar_key1")), GetReportGridView(), Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Tidak bisa menemukan file untuk hapus : {0}"), row("gambar_key1")), ReportGridView, Nothing, String.Empty, False)
                             ' Updates are queued only while this box is cleared. While it is set,
                             ' missing files are only counted and logged.
-                            If Not GetActiveCheck().Checked Then
+                            If Not ActiveCheck.Checked Then
                                 ' The WHERE clause tests kode_Barang alone, so every row with that
                                 ' code is cleared, whatever its toko_kode.
                                 isi.Add("Update mDtbarang Set gambar_key1='' where kode_Barang='" & SqlText(row("kode_Barang")) & "'")
@@ -69,8 +69,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                             ' xjml is not reset between passes, so the final alert reports the
                             ' total for both.
                             xjml += 1
-                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Tidak bisa menemukan file untuk hapus : {0}"), row("gambar_key1")), GetReportGridView(), Nothing, String.Empty, False)
-                            If Not GetActiveCheck().Checked Then
+                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Tidak bisa menemukan file untuk hapus : {0}"), row("gambar_key1")), ReportGridView, Nothing, String.Empty, False)
+                            If Not ActiveCheck.Checked Then
                                 isi.Add("Update mDtbarang Set gambar_key1='' where kode_Barang='" & SqlText(row("kode_Barang")) & "'")
                             End If
                         End If
@@ -82,10 +82,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Done Terchek {0} referensi tidak valid"), xjml), 5000)
             End If
         Catch ex As Exception
@@ -96,10 +96,10 @@ Partial Public NotInheritable Class BatchProcessForm3
     Private Sub UpdateCheckCaption(sender As Object, e As System.EventArgs)
         Try
             ' The caption follows the box state, and any error while setting it is ignored.
-            If GetActiveCheck().Checked Then
-                GetActiveCheck().Text = TranslationModule.Translate("Auto Hapus Nama Barang Tidak Found")
+            If ActiveCheck.Checked Then
+                ActiveCheck.Text = TranslationModule.Translate("Auto Hapus Nama Barang Tidak Found")
             Else
-                GetActiveCheck().Text = TranslationModule.Translate("Skip Hapus Nama Barang Tidak Found")
+                ActiveCheck.Text = TranslationModule.Translate("Skip Hapus Nama Barang Tidak Found")
             End If
         Catch
         End Try
@@ -107,7 +107,7 @@ Partial Public NotInheritable Class BatchProcessForm3
 
     Private Sub AddCheckedEntries(sender As Object, e As System.EventArgs)
         Try
-            If Not GetDeletedCheck().Checked And Not GetArchivedCheck().Checked Then
+            If Not DeletedCheck.Checked And Not ArchivedCheck.Checked Then
                 XtraMessageBox.Show(TranslationModule.Translate("Silahkan pilih minimal 1 kategori SQL Delete yang akan dihapus"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Return
             End If
@@ -127,12 +127,12 @@ Partial Public NotInheritable Class BatchProcessForm3
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
                     Application.DoEvents()
-                    If GetDeletedCheck().Checked Then
+                    If DeletedCheck.Checked Then
                         ' Each selected branch yields one statement per ticked table. For example,
                         ' 2 branches with both boxes ticked give 4 deletes.
                         isi.Add("Delete from stock where cabang_kode='" & SqlText(SelectedItems(p)) & "'")
                     End If
-                    If GetArchivedCheck().Checked Then
+                    If ArchivedCheck.Checked Then
                         isi.Add("Delete from stockGlobal where cabang_kode='" & SqlText(SelectedItems(p)) & "'")
                     End If
                 Next
@@ -140,10 +140,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -165,24 +165,24 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
-                GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
+                GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
                 For Each row As DataRow In tb.Rows
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
                     Application.DoEvents()
                     Dim temp As String = row("kode_Barang")
                     Dim temp_hasil As String = temp
-                    If GetCheckG().Checked Then
+                    If CheckG.Checked Then
                         ' The transforms run in a fixed order: this step, then appending the
                         ' alternative code, then upper-casing. For example, "ab1" with alternative
                         ' "x" and the last two boxes ticked becomes "AB1X".
                         temp_hasil = AppHelper.ReplaceDoubleSpaces(temp)
                     End If
-                    If GetCheckF().Checked Then
+                    If CheckF.Checked Then
                         ' The alternative code is appended with no separator.
                         temp_hasil = temp_hasil & "" & row("kode_Barang_alternatif")
                     End If
-                    If GetCheckH().Checked Then
+                    If CheckH.Checked Then
                         temp_hasil = temp_hasil.ToUpper
                     End If
 
@@ -193,17 +193,17 @@ Partial Public NotInheritable Class BatchProcessForm3
                         ' The WHERE clause matches the old code in every shop, not only
                         ' ContextName.
                         isi.Add("Update mDtbarang Set kode_Barang='" & AppHelper.EscapeQuotes(temp_hasil) & "' where kode_Barang='" & SqlText(row("kode_Barang")) & "'")
-                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Konversi {0} Fix "), temp_hasil), GetReportGridView(), Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Konversi {0} Fix "), temp_hasil), ReportGridView, Nothing, String.Empty, False)
                     End If
                 Next
 
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Done {0} referensi berubah"), xjml), 5000)
             End If
         Catch ex As Exception
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class BatchProcessForm3
 
     Private Sub AddCheckedEntriesAlternate(sender As Object, e As System.EventArgs)
         Try
-            If Not GetDeletedCheck().Checked And Not GetArchivedCheck().Checked Then
+            If Not DeletedCheck.Checked And Not ArchivedCheck.Checked Then
                 XtraMessageBox.Show(TranslationModule.Translate("Silahkan pilih minimal 1 kategori SQL Alternatif yang akan ditambahkan"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Return
             End If
@@ -232,10 +232,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
                     Application.DoEvents()
-                    If GetDeletedCheck().Checked Then
+                    If DeletedCheck.Checked Then
                         isi.Add("Update mDtbarang Set kode_Barang=kode_Barang + '" & SqlText(SelectedItems(p)) & "'")
                     End If
-                    If GetArchivedCheck().Checked Then
+                    If ArchivedCheck.Checked Then
                         isi.Add("Update mDtbarang Set kode_Barang='" & SqlText(SelectedItems(p)) & "'")
                     End If
                 Next
@@ -243,10 +243,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub FormatEditorText(sender As Object, e As System.EventArgs)
-        GetTitleText().Text = AppHelper.BrowseForFolderUntilValid(GetTitleText().Text)
+        TitleText.Text = AppHelper.BrowseForFolderUntilValid(TitleText.Text)
     End Sub
 
     Private Sub MatchFilesToRecords(sender As Object, e As System.EventArgs)
@@ -262,10 +262,10 @@ Partial Public NotInheritable Class BatchProcessForm3
             ' This throws for an empty or missing folder, and the Catch then shows the message.
             ' The three-letter pattern also returns files whose extension merely starts with
             ' "jpg".
-            Dim dirFiles As String() = Directory.GetFiles(GetTitleText().Text,
+            Dim dirFiles As String() = Directory.GetFiles(TitleText.Text,
                  "*.jpg", SearchOption.AllDirectories)
             If dirFiles.Length = 0 Then
-                XtraMessageBox.Show(String.Format(TranslationModule.Translate("Tidak ada data gambar *.jpg pada path berikut : {0}"), GetTitleText().Text), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                XtraMessageBox.Show(String.Format(TranslationModule.Translate("Tidak ada data gambar *.jpg pada path berikut : {0}"), TitleText.Text), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Return
             End If
             If XtraMessageBox.Show(TranslationModule.Translate("Yakin ingin autoisi url gambar ?"), TranslationModule.Translate("Konfirmasi"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
-                GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
+                GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
                 For Each imageFile As String In dirFiles
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
@@ -297,12 +297,12 @@ Partial Public NotInheritable Class BatchProcessForm3
                     Dim xkode_Barang As String = Path.GetFileNameWithoutExtension(imageFile)
                     Dim rowXX As DataRow = tb_mstock.Rows.Find(xkode_Barang)
                     If rowXX Is Nothing Then
-                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Tidak bisa menemukan kode Barang : {0}"), imageFile), GetReportGridView(), Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Tidak bisa menemukan kode Barang : {0}"), imageFile), ReportGridView, Nothing, String.Empty, False)
                     ElseIf File.Exists(imageFile) Then
                         xjml += 1
                         ' The full path as found is stored, including any subfolder.
                         isi.Add("Update mDtbarang Set gambar_key1='" & AppHelper.EscapeQuotes(imageFile) & "' where kode_Barang='" & SqlText(rowXX("kode_Barang")) & "'")
-                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Toko gambar : {0}"), imageFile), GetReportGridView(), Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("Toko gambar : {0}"), imageFile), ReportGridView, Nothing, String.Empty, False)
                     End If
                 Next
 
@@ -310,10 +310,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Done {0} referensi berubah"), xjml), 5000)
             End If
         Catch ex As Exception
@@ -323,7 +323,7 @@ Partial Public NotInheritable Class BatchProcessForm3
 
     Private Sub ExportSelectedColumns(sender As Object, e As System.EventArgs)
         Try
-            If Not GetCheckA().Checked And Not GetCheckB().Checked And Not GetCheckD().Checked And Not GetCheckC().Checked And Not GetCheckE().Checked Then
+            If Not CheckA.Checked And Not CheckB.Checked And Not CheckD.Checked And Not CheckC.Checked And Not CheckE.Checked Then
                 XtraMessageBox.Show(TranslationModule.Translate("Silahkan pilih minimal 1 kategori SQL Delete yang akan dihapus"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Return
             End If
@@ -332,7 +332,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim xkey As String = String.Empty
                 ' A value of 0 takes names from nama_Barang1. Any other value takes them from
                 ' nama_Barang2.
-                If GetLookUpB().EditValue = 0 Then
+                If LookUpB.EditValue = 0 Then
                     xkey = "nama_Barang1"
                 Else
                     xkey = "nama_Barang2"
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ' combination and is updated that many times.
                 DataAccess.ControlTypeName = "Select a.toko_nama," & DataAccess.ConfigFileName &
                         ",c.merek,d.lokasi_fix1,e.lokasi_fix2,a.* from mDtbarang a inner join mToko b on a.toko_kode=b.toko_kode inner join mKategori c on a.kategori_kode=c.kategori_kode inner join mDtbarang_lokasi1 d on d.kode_Barang=a.kode_Barang inner join mDtbarang_lokasi2 e on e.kode_Barang=a.kode_Barang where a.kategori_kode='" &
-                        SqlText(GetLookUpA().EditValue) & "' and a.toko_kode='" & SqlText(ContextName) & "'"
+                        SqlText(LookUpA.EditValue) & "' and a.toko_kode='" & SqlText(ContextName) & "'"
                 Dim tb As DataTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "mdtbarang2")
                 ProgressBar.Properties.Step = 1
                 ProgressBar.Properties.PercentView = True
@@ -353,7 +353,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
                 Dim xjml As Integer = 0
-                GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
+                GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
                 For Each row As DataRow In tb.Rows
                     xjml += 1
                     ProgressBar.PerformStep()
@@ -361,35 +361,35 @@ Partial Public NotInheritable Class BatchProcessForm3
                     Application.DoEvents()
 
                     Dim xtemp As String = String.Empty
-                    If GetCheckB().Checked Then
+                    If CheckB.Checked Then
                         ' Every ticked target column gets the same value, the one read from xkey.
                         ' The tick order here only sets the order of the SET clauses.
                         xtemp = AppendQuotedClause(xtemp, "nama_Barang2", row(xkey))
                     End If
-                    If GetCheckA().Checked Then
+                    If CheckA.Checked Then
                         xtemp = AppendQuotedClause(xtemp, "nama_Barang", row(xkey))
                     End If
-                    If GetCheckD().Checked Then
+                    If CheckD.Checked Then
                         xtemp = AppendQuotedClause(xtemp, "harga", row(xkey))
                     End If
-                    If GetCheckC().Checked Then
+                    If CheckC.Checked Then
                         xtemp = AppendQuotedClause(xtemp, "lokasi1", row(xkey))
                     End If
-                    If GetCheckE().Checked Then
+                    If CheckE.Checked Then
                         xtemp = AppendQuotedClause(xtemp, "lokasi2", row(xkey))
                     End If
                     ' The WHERE clause repeats the category filter, so only rows in the chosen
                     ' category change.
-                    isi.Add("Update mDtbarang" & xtemp & " where kode_Barang='" & SqlText(row("kode_Barang")) & "' and kategori_kode='" & SqlText(GetLookUpA().EditValue) & "'")
+                    isi.Add("Update mDtbarang" & xtemp & " where kode_Barang='" & SqlText(row("kode_Barang")) & "' and kategori_kode='" & SqlText(LookUpA.EditValue) & "'")
                 Next
 
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -418,12 +418,12 @@ Partial Public NotInheritable Class BatchProcessForm3
             ' Value 1 makes nama_Barang2 the source in ExportSelectedColumns, so the CheckB clause
             ' would write that column onto itself. Any other value ticks CheckB again and
             ' overrides the user's earlier choice.
-            If GetLookUpB().EditValue = 1 Then
-                GetCheckB().Checked = False
-                GetCheckB().Enabled = False
+            If LookUpB.EditValue = 1 Then
+                CheckB.Checked = False
+                CheckB.Enabled = False
             Else
-                GetCheckB().Checked = True
-                GetCheckB().Enabled = True
+                CheckB.Checked = True
+                CheckB.Enabled = True
             End If
         Catch
         End Try

@@ -7,7 +7,7 @@ Partial Public NotInheritable Class BatchProcessForm3
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143208290)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim fix As New List(Of String)
-                Dim VTSZ As DataTable = DataAccess2.FillDataTable(CallerVerifier.GetString2(-1143206834) + ContextName + CallerVerifier.GetString2(-1143206424) & GetLookUpA().EditValue & CallerVerifier.GetString2(-1144100262), CallerVerifier.GetString2(-1143207981))
+                Dim VTSZ As DataTable = DataAccess2.FillDataTable(CallerVerifier.GetString2(-1143206834) + ContextName + CallerVerifier.GetString2(-1143206424) & LookUpA.EditValue & CallerVerifier.GetString2(-1144100262), CallerVerifier.GetString2(-1143207981))
                 ProgressBar.Properties.Step = 1
                 ProgressBar.Properties.PercentView = True
                 ProgressBar.Properties.Maximum = VTSZ.Rows.Count
@@ -15,31 +15,31 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ProgressBar.EditValue = 0
                 Dim changedCount As Integer = 0
 
-                GridHelper.BindNoteColumn(GetReportGrid(), GetReportGridView(), False)
+                GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
                 For Each row As DataRow In VTSZ.Rows
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
                     Application.DoEvents()
                     Dim value As String = row.Item(CallerVerifier.GetString2(-1143206454))
                     Dim newvalue As String = value
-                    If GetCheckSpaces().Checked Then
+                    If CheckSpaces.Checked Then
                         newvalue = AppHelper.ReplaceDoubleSpaces(value)
                     End If
-                    If GetCheckH().Checked Then
+                    If CheckH.Checked Then
                         newvalue = newvalue.ToUpper
                     End If
                     If Not value = newvalue Then
                         changedCount += 1
-                        fix.Add(CallerVerifier.GetString2(-1143206458) + AppHelper.EscapeQuotes(newvalue) + CallerVerifier.GetString2(-1143206517) & row.Item(CallerVerifier.GetString2(-1144622751)) & CallerVerifier.GetString2(-1143206762) & GetLookUpA().EditValue & CallerVerifier.GetString2(-1144100262))
+                        fix.Add(CallerVerifier.GetString2(-1143206458) + AppHelper.EscapeQuotes(newvalue) + CallerVerifier.GetString2(-1143206517) & row.Item(CallerVerifier.GetString2(-1144622751)) & CallerVerifier.GetString2(-1143206762) & LookUpA.EditValue & CallerVerifier.GetString2(-1144100262))
                     End If
                 Next
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143209718)), changedCount), 5000)
             End If
         Catch ex As Exception
@@ -48,16 +48,16 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
     Private Sub OpenLinkInBrowser(sender As Object, e As EventArgs)
         Try
-            Process.Start(CallerVerifier.GetString2(-1144131564), String.Format(CallerVerifier.GetString2(-1144131079), GetTitleText().Text))
+            Process.Start(CallerVerifier.GetString2(-1144131564), String.Format(CallerVerifier.GetString2(-1144131079), TitleText.Text))
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub UpdateCheckBoxCaption(sender As Object, e As EventArgs)
-        If GetCheckK().Checked Then
-            GetCheckK().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144235857))
+        If CheckK.Checked Then
+            CheckK.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144235857))
         Else
-            GetCheckK().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144234542))
+            CheckK.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144234542))
         End If
     End Sub
     Private Sub ListSelectedItems(sender As Object, e As EventArgs)
@@ -78,10 +78,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -105,10 +105,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
 
         Catch ex As Exception
@@ -127,16 +127,16 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ProgressBar.Properties.Maximum = SelectedItems.Length
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
-                Dim eloidezo As String = DatabaseHelper.ToSqlDateTime(GetDateA().Text)
+                Dim eloidezo As String = DatabaseHelper.ToSqlDateTime(DateA.Text)
                 If eloidezo = String.Empty Then
                     eloidezo = CallerVerifier.GetString2(-1144224437)
                 Else
                     eloidezo = CallerVerifier.GetString2(-1144101247) & eloidezo & CallerVerifier.GetString2(-1144101247)
                 End If
                 Dim conditionText As String
-                If GetLookUpC().EditValue = 0 Then
+                If LookUpC.EditValue = 0 Then
                     conditionText = CallerVerifier.GetString2(-1143205981)
-                ElseIf GetLookUpC().EditValue = 1 Then
+                ElseIf LookUpC.EditValue = 1 Then
                     conditionText = CallerVerifier.GetString2(-1143205964)
                 Else
                     conditionText = CallerVerifier.GetString2(-1143205991)
@@ -152,10 +152,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().axpd = True
-                ServiceRegistry.GetSlot67().axpo(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().axpf(ContextName)
-                ServiceRegistry.GetSlot67().axpd = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

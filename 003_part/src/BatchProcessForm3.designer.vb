@@ -70,4 +70,38 @@ Partial NotInheritable Class BatchProcessForm3
     Friend WithEvents PortSpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents AdjustDatesButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ExpiryDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TitleText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SearchText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ModeCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckA As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckB As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckC As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckD As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckE As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckF As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckG As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckH As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckK As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckSpaces As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ActiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DeletedCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ArchivedCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ToDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents DateA As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents RegionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpA As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpB As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpC As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents PercentTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NameText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RatioEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents prd_grant2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TxtAmount_Debt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LimitSpin As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents CountSpin As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PageSpin As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents FilterLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ApplyLabel As DevExpress.XtraEditors.LabelControl
 End Class

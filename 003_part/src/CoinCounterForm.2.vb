@@ -33,17 +33,17 @@ Partial Public NotInheritable Class CoinCounterForm
     ''' </summary>
     Private Sub LoadSpinners(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            _editBoxes(0) = Me.GetSpinEdit01
-            _editBoxes(1) = Me.GetSpinEdit02
-            _editBoxes(2) = Me.GetSpinEdit03
-            _editBoxes(3) = Me.GetSpinEdit04
-            _editBoxes(4) = Me.GetSpinEdit05
-            _editBoxes(5) = Me.GetSpinEdit06
-            _editBoxes(6) = Me.GetSpinEdit07
-            _editBoxes(7) = Me.GetSpinEdit08
-            _editBoxes(8) = Me.GetSpinEdit09
-            _editBoxes(9) = Me.GetSpinEdit10
-            _editBoxes(10) = Me.GetSpinEdit11
+            _editBoxes(0) = Me.SpinEdit01
+            _editBoxes(1) = Me.SpinEdit02
+            _editBoxes(2) = Me.SpinEdit03
+            _editBoxes(3) = Me.SpinEdit04
+            _editBoxes(4) = Me.SpinEdit05
+            _editBoxes(5) = Me.SpinEdit06
+            _editBoxes(6) = Me.SpinEdit07
+            _editBoxes(7) = Me.SpinEdit08
+            _editBoxes(8) = Me.SpinEdit09
+            _editBoxes(9) = Me.SpinEdit10
+            _editBoxes(10) = Me.SpinEdit11
             ' Slots 11 to 14 use the form's own cent spinners rather than the GetSpinEdit getters.
             _editBoxes(11) = Me.TenCentSpin
             _editBoxes(12) = Me.FiveCentSpin
@@ -85,11 +85,11 @@ Partial Public NotInheritable Class CoinCounterForm
     ''' </summary>
     Private Sub CalculateTotal()
         Try
-            TotalTextBox.EditValue = (GetSpinEdit01.EditValue * 500) + (GetSpinEdit02.EditValue * 200) + (GetSpinEdit03.EditValue * 100) + (GetSpinEdit04.EditValue * 50) + (GetSpinEdit05.EditValue * 20) + (GetSpinEdit06.EditValue * 10) + (GetSpinEdit07.EditValue * 5)
+            TotalTextBox.EditValue = (SpinEdit01.EditValue * 500) + (SpinEdit02.EditValue * 200) + (SpinEdit03.EditValue * 100) + (SpinEdit04.EditValue * 50) + (SpinEdit05.EditValue * 20) + (SpinEdit06.EditValue * 10) + (SpinEdit07.EditValue * 5)
             ' This adds to the value set on the line above, so the two lines must run in this
             ' order. Swapping them, or assigning here instead of adding, would drop the note
             ' totals.
-            TotalTextBox.EditValue += (GetSpinEdit08.EditValue * 2) + (GetSpinEdit09.EditValue * 1) + (GetSpinEdit10.EditValue * 0.5) + (GetSpinEdit11.EditValue * 0.2) + (TenCentSpin.EditValue * 0.1) + (FiveCentSpin.EditValue * 0.05) + (TwoCentSpin.EditValue * 0.02) + (OneCentSpin.EditValue * 0.01)
+            TotalTextBox.EditValue += (SpinEdit08.EditValue * 2) + (SpinEdit09.EditValue * 1) + (SpinEdit10.EditValue * 0.5) + (SpinEdit11.EditValue * 0.2) + (TenCentSpin.EditValue * 0.1) + (FiveCentSpin.EditValue * 0.05) + (TwoCentSpin.EditValue * 0.02) + (OneCentSpin.EditValue * 0.01)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
@@ -117,63 +117,63 @@ Partial Public NotInheritable Class CoinCounterForm
     End Sub
 
     Private Sub DecrementFiveHundred(sender As Object, e As EventArgs)
-        With GetSpinEdit01
+        With SpinEdit01
             .EditValue = .EditValue - 1
         End With
     End Sub
 
     Private Sub IncrementFiveHundred(sender As Object, e As EventArgs)
-        With GetSpinEdit01
+        With SpinEdit01
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub OnFiveHundredChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit01, GetPictureEdit01)
+        UpdateSpinState(SpinEdit01, PictureEdit01)
     End Sub
 
     Private Sub DecrementTwoHundred(sender As Object, e As EventArgs)
-        With GetSpinEdit02
+        With SpinEdit02
             .EditValue = .EditValue - 1
         End With
     End Sub
 
     Private Sub IncrementTwoHundred(sender As Object, e As EventArgs)
-        With GetSpinEdit02
+        With SpinEdit02
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub OnTwoHundredChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit02, GetPictureEdit02)
+        UpdateSpinState(SpinEdit02, PictureEdit02)
     End Sub
 
     Private Sub OnOneHundredChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit03, GetPictureEdit03)
+        UpdateSpinState(SpinEdit03, PictureEdit03)
     End Sub
     Private Sub OnFiftyChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit04, GetPictureEdit04)
+        UpdateSpinState(SpinEdit04, PictureEdit04)
     End Sub
     Private Sub OnTwentyChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit05, GetPictureEdit05)
+        UpdateSpinState(SpinEdit05, PictureEdit05)
     End Sub
     Private Sub OnTenChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit06, GetPictureEdit06)
+        UpdateSpinState(SpinEdit06, PictureEdit06)
     End Sub
     Private Sub OnFiveChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit07, GetPictureEdit07)
+        UpdateSpinState(SpinEdit07, PictureEdit07)
     End Sub
     Private Sub OnTwoChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit08, GetPictureEdit08)
+        UpdateSpinState(SpinEdit08, PictureEdit08)
     End Sub
     Private Sub OnOneChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit09, GetPictureEdit09)
+        UpdateSpinState(SpinEdit09, PictureEdit09)
     End Sub
     Private Sub OnHalfChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit10, GetPictureEdit10)
+        UpdateSpinState(SpinEdit10, PictureEdit10)
     End Sub
     Private Sub OnTwentyCentChanged(sender As Object, e As EventArgs)
-        UpdateSpinState(GetSpinEdit11, GetPictureEdit11)
+        UpdateSpinState(SpinEdit11, PictureEdit11)
     End Sub
 
     ''' <summary>
@@ -194,48 +194,48 @@ Partial Public NotInheritable Class CoinCounterForm
     End Sub
 
     Private Sub DecrementOneHundred(sender As Object, e As EventArgs)
-        With GetSpinEdit03
+        With SpinEdit03
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementFifty(sender As Object, e As EventArgs)
-        With GetSpinEdit04
+        With SpinEdit04
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementTwenty(sender As Object, e As EventArgs)
-        With GetSpinEdit05
+        With SpinEdit05
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementTen(sender As Object, e As EventArgs)
-        With GetSpinEdit06
+        With SpinEdit06
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementFive(sender As Object, e As EventArgs)
-        With GetSpinEdit07
+        With SpinEdit07
             .EditValue = .EditValue - 1
         End With
     End Sub
 
     Private Sub DecrementTwo(sender As Object, e As EventArgs)
-        With GetSpinEdit08
+        With SpinEdit08
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementOne(sender As Object, e As EventArgs)
-        With GetSpinEdit09
+        With SpinEdit09
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementHalf(sender As Object, e As EventArgs)
-        With GetSpinEdit10
+        With SpinEdit10
             .EditValue = .EditValue - 1
         End With
     End Sub
     Private Sub DecrementTwentyCent(sender As Object, e As EventArgs)
-        With GetSpinEdit11
+        With SpinEdit11
             .EditValue = .EditValue - 1
         End With
     End Sub
@@ -267,31 +267,31 @@ Partial Public NotInheritable Class CoinCounterForm
     End Sub
 
     Private Sub IncrementOneHundred(sender As Object, e As EventArgs)
-        With GetSpinEdit03
+        With SpinEdit03
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementFifty(sender As Object, e As EventArgs)
-        With GetSpinEdit04
+        With SpinEdit04
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementTwenty(sender As Object, e As EventArgs)
-        With GetSpinEdit05
+        With SpinEdit05
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementTen(sender As Object, e As EventArgs)
-        With GetSpinEdit06
+        With SpinEdit06
             .EditValue = .EditValue + 1
         End With
     End Sub
 
     Private Sub IncrementFive(sender As Object, e As EventArgs)
-        With GetSpinEdit07
+        With SpinEdit07
             .EditValue = .EditValue + 1
         End With
     End Sub
