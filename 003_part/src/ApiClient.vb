@@ -4,7 +4,7 @@ Imports System.Text
 Imports Newtonsoft.Json
 
 Public NotInheritable Class ApiClient
-    Public Shared Context As New PaymentGateway2.PosSettings2
+    Friend Shared Context As New PaymentGateway2.PosSettings2
     Public Shared ServiceUrl As String = "http://127.0.0.1:4045/smaxoptoperation"
     ''' <summary>
     ''' NullValueHandling.Ignore leaves null request properties out of the JSON.

@@ -1257,7 +1257,7 @@ Public NotInheritable Class AppHelper
         End Try
     End Function
 
-    Public Shared Sub AppendFieldToLists(value As Object, columnName As String, ByRef columns As String, ByRef values As String, isUnicode As Boolean, emptyAsNull As Boolean, separatorAfter As Boolean)
+    Public Shared Sub AppendFieldToLists(value As Object, columnName As String, ByRef columns As String, ByRef values As String, Optional isUnicode As Boolean = True, Optional emptyAsNull As Boolean = False, Optional separatorAfter As Boolean = False)
         Try
             If value Is Nothing Then Return
             If value Is DBNull.Value Then Return

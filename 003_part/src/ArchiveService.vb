@@ -27,6 +27,25 @@ Public NotInheritable Class ArchiveService
     End Function
 
     ''' <summary>
+    ''' Restores a file that CompressFileGzip wrote.
+    ''' </summary>
+    Public Shared Function DecompressFileGzip(ByVal sourceFilePath As String, ByVal targetFilePath As String) As Boolean
+        Try
+            Using reader As FileStream = New FileStream(sourceFilePath, FileMode.Open, FileAccess.Read)
+                Using zip As GZipStream = New GZipStream(reader, CompressionMode.Decompress)
+                    Using writer As FileStream = New FileStream(targetFilePath, FileMode.Create, FileAccess.Write)
+                        zip.CopyTo(writer)
+                    End Using
+                End Using
+            End Using
+            Return True
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Returns True only when entryName, resolved against baseFolder, stays under it. An empty or
     ''' Nothing base means the current directory. For example, "..\a.txt" under "C:\data" resolves
     ''' to "C:\a.txt" and is rejected.

@@ -87,7 +87,7 @@ Partial Public NotInheritable Class DataAccess
                             ElseIf dateTimeFields.Contains(CStr(columns.Fields(i1))) Then
                                 sql += CallerVerifier.GetString2(-1144460651) & Format(dt.EditValue, CallerVerifier.GetString2(-1144460732)) & CallerVerifier.GetString2(-1144460676)
                             Else
-                                sql += CallerVerifier.GetString2(-1144460651) & FormatDateTime(dt.EditValue, DateFormat.ShortDate) & CallerVerifier.GetString2(-1144460676)
+                                sql += CallerVerifier.GetString2(-1144460651) & FormatDateTime(dt.EditValue, Microsoft.VisualBasic.DateFormat.ShortDate) & CallerVerifier.GetString2(-1144460676)
                             End If
                         ElseIf ControlTypeName = CallerVerifier.GetString2(-1144134126) Then
                             Dim nu As TimeEdit = controls(i1)

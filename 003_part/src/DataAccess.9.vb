@@ -70,7 +70,7 @@ Partial Public NotInheritable Class DataAccess
                             If dateTimeFields.Contains(columns.Fields(k)) Then
                                 sql = sql + CallerVerifier.GetString2(-1144460651) + Format(dtEdit.EditValue, CallerVerifier.GetString2(-1144460732)) + CallerVerifier.GetString2(-1144460676)
                             Else
-                                sql = sql + CallerVerifier.GetString2(-1144460651) + FormatDateTime(CDate(dtEdit.EditValue), DateFormat.ShortDate) + CallerVerifier.GetString2(-1144460676)
+                                sql = sql + CallerVerifier.GetString2(-1144460651) + FormatDateTime(CDate(dtEdit.EditValue), Microsoft.VisualBasic.DateFormat.ShortDate) + CallerVerifier.GetString2(-1144460676)
                             End If
                         End If
                     ElseIf ControlTypeName = CallerVerifier.GetString2(-1144134126) Then

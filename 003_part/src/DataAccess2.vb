@@ -10,7 +10,18 @@ Public NotInheritable Class DataAccess2
 
     Public Shared DefaultSetting As String = "{0:n3}"
     Public Shared ConnectionString As String
+    ' The local data file that the program opens (FileListForm picks it, the exports name it).
+    Public Shared DefaultFileName As String = String.Empty
     Public Shared SharedConnection As New OleDbConnection
+
+    ''' <summary>
+    ''' The local file's connection string under the name the readers use.
+    ''' </summary>
+    Public Shared ReadOnly Property OleConnection As String
+        Get
+            Return ConnectionString
+        End Get
+    End Property
     Public Shared ReaderCacheOne As OleDbDataReader
     Public Shared ReaderCacheTwo As OleDbDataReader
     Public Shared ReaderCacheThree As OleDbDataReader

@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Partial Public NotInheritable Class DataImportHelper
 
 #Region "_Metody"
-    Public Shared Function SyncDatabase(ByVal sourceConnection As String, ByVal targetConnection As String, ByVal companyNumber As Integer, ByVal logView As GridView, ByVal progressBar As ProgressBarControl, ByVal askToConfirm As Boolean, ByVal showMessages As Boolean, ByVal includeIssued As Boolean, ByVal includeReceived As Boolean) As Boolean
+    Public Shared Function SyncDatabase(ByVal sourceConnection As String, ByVal targetConnection As String, ByVal companyNumber As Integer, ByVal logView As GridView, ByVal progressBar As ProgressBarControl, ByVal askToConfirm As Boolean, ByVal showMessages As Boolean, ByVal includeIssued As Boolean, Optional ByVal includeReceived As Boolean = False) As Boolean
         If Not logView Is Nothing Then GridHelper.BindNoteColumn(logView.GridControl, logView, False)
         Dim odr As DataRow
         Dim ms_Report As String = String.Empty

@@ -424,7 +424,7 @@ Partial Public NotInheritable Class DataImportHelper
             log += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142151016)), firstTargetFile, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142151099), String.Empty)), CallerVerifier.GetString2(-1144108132))
             ' Each package goes to its own folder setting. If extraction throws, control jumps to
             ' Catch, so the service is not restarted and the database steps are skipped.
-            ArchiveService.ExtractArchive(firstTargetFile, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142151099), String.Empty)))
+            ArchiveService.ExtractZipArchive(firstTargetFile, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142151099), String.Empty)))
             If progressBar IsNot Nothing Then progressBar.EditValue = 2
             If logView IsNot Nothing Then
 
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class DataImportHelper
             End If
 
             log += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142151016)), secondTargetFile, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142150676), String.Empty)), CallerVerifier.GetString2(-1144108132))
-            ArchiveService.ExtractArchive(secondTargetFile, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142150676), String.Empty)))
+            ArchiveService.ExtractZipArchive(secondTargetFile, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142150676), String.Empty)))
             If progressBar IsNot Nothing Then progressBar.EditValue = 3
             If logView IsNot Nothing Then
 

@@ -33,7 +33,7 @@ Partial Module DataImporter
     Public Async Function LoadAlternateDataSetAsync(showalert As Boolean, alert As String, ByVal tableEdit As DevExpress.XtraEditors.MemoEdit, query As String, rowsCount As String, varlist As String) As Task(Of DataSet)
         Dim uurl As String
 
-        SplashScreenManager.ShowForm(frmPrintingSettings, GetType(WaitForm), True, True, False)
+        SplashScreenManager.ShowForm(My.Forms.AppHost, GetType(WaitForm), True, True, False)
         Try
             LoadConfiguration()
 

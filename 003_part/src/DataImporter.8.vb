@@ -131,13 +131,13 @@ Partial Module DataImporter
             ' Sprawdzenie wymaganych parametrów połączenia 
             LoadConfiguration()
             If ApiKey = String.Empty Then
-                LastResult.Succeeded = False
+                LastResult.Success = False
                 LastResult.FileName = CallerVerifier.GetString2(-1144098955)
             ElseIf ApiSecret = String.Empty Then
-                LastResult.Succeeded = False
+                LastResult.Success = False
                 LastResult.FileName = CallerVerifier.GetString2(-1144098582)
             ElseIf InvoiceModels.Status IsNot Nothing AndAlso AppHelper.IsNullOrEmptyValue(InvoiceModels.Status.URL_DCL) = True Then
-                LastResult.Succeeded = False
+                LastResult.Success = False
                 LastResult.FileName = CallerVerifier.GetString2(-1144098659)
             Else
                 Dim client As HttpClient = New HttpClient
@@ -166,9 +166,9 @@ Partial Module DataImporter
                     ' FolderPath holds the XML reply text itself, not a folder path.
                     ' FillRowsFromXml reads the rows from it below.
                     LastResult.FolderPath = responseBody
-                    LastResult.Succeeded = True
+                    LastResult.Success = True
                 Else
-                    LastResult.Succeeded = False
+                    LastResult.Success = False
                     LastResult.FileName = String.Format(CallerVerifier.GetString2(-1144098338), response.StatusCode, response.Content)
                 End If
             End If
@@ -176,7 +176,7 @@ Partial Module DataImporter
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144098451) & showError.Message.ToString, 10000)
         End Try
         ' Every failed check or request stops here, before the table is built.
-        If LastResult.Succeeded = False Then
+        If LastResult.Success = False Then
             XtraMessageBox.Show(LastResult.FileName, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If

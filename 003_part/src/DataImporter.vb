@@ -6,7 +6,145 @@ Partial Module DataImporter
 #Region "FILE"
 
     Private ExportFolder As String
-    Public eboks_encoding_utf8 As System.Text.Encoding
+    Public eboks_encoding_utf8 As System.Text.Encoding = New System.Text.UTF8Encoding(False)
+
+    ' The service settings that LoadConfiguration reads: the key pair sent in the request headers
+    ' and the addresses of the service's calls. Their names are not in the source, so each is kept
+    ' under the settings key by its own name.
+    Public ApiKey As String = String.Empty
+    Public ApiSecret As String = String.Empty
+    Public ceip As String = String.Empty
+    Public BaseUrl As String = String.Empty
+    Public UploadUrl As String = String.Empty
+    Public DownloadUrl As String = String.Empty
+    Public ApiEndpoint As String = String.Empty
+    Public SettingValue04 As String = String.Empty
+    Public SettingValue08 As String = String.Empty
+    ' The last message, XML and result of an export or import.
+    Public LastMessage As String = String.Empty
+    Public ExportedXml As String = String.Empty
+    Public XmlContent As String = String.Empty
+    Public LastResult As New ReportOptions
+
+    ''' <summary>
+    ''' The UTF-8 encoding without byte order mark (eboks_encoding_utf8) under the names the XML
+    ''' writers use.
+    ''' </summary>
+    Public ReadOnly Property Utf8NoBomEncoding As System.Text.Encoding
+        Get
+            Return eboks_encoding_utf8
+        End Get
+    End Property
+    Public ReadOnly Property ExportEncoding As System.Text.Encoding
+        Get
+            Return eboks_encoding_utf8
+        End Get
+    End Property
+    Public ReadOnly Property XmlEncoding As System.Text.Encoding
+        Get
+            Return eboks_encoding_utf8
+        End Get
+    End Property
+    Public ReadOnly Property OutputEncoding As System.Text.Encoding
+        Get
+            Return eboks_encoding_utf8
+        End Get
+    End Property
+    Public ReadOnly Property DefaultEncoding As System.Text.Encoding
+        Get
+            Return eboks_encoding_utf8
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Loads the provider and status settings that the main window keeps (FormLauncher.DocumentType
+    ''' and PostingGroup, as JSON) and the service's key pair and addresses from the settings key.
+    ''' </summary>
+    Public Sub LoadConfiguration()
+        If Not String.IsNullOrEmpty(FormLauncher.DocumentType) Then InvoiceModels.LoadSettings(FormLauncher.DocumentType)
+        If Not String.IsNullOrEmpty(FormLauncher.PostingGroup) Then InvoiceModels.LoadStatus(FormLauncher.PostingGroup)
+        If DataAccess.SettingsKey Is Nothing Then Return
+        ApiKey = CStr(DataAccess.SettingsKey.GetValue("ApiKey", String.Empty))
+        ApiSecret = CStr(DataAccess.SettingsKey.GetValue("ApiSecret", String.Empty))
+        ceip = CStr(DataAccess.SettingsKey.GetValue("ceip", String.Empty))
+        BaseUrl = CStr(DataAccess.SettingsKey.GetValue("BaseUrl", String.Empty))
+        UploadUrl = CStr(DataAccess.SettingsKey.GetValue("UploadUrl", String.Empty))
+        DownloadUrl = CStr(DataAccess.SettingsKey.GetValue("DownloadUrl", String.Empty))
+        ApiEndpoint = CStr(DataAccess.SettingsKey.GetValue("ApiEndpoint", String.Empty))
+        SettingValue04 = CStr(DataAccess.SettingsKey.GetValue("SettingValue04", String.Empty))
+        SettingValue08 = CStr(DataAccess.SettingsKey.GetValue("SettingValue08", String.Empty))
+    End Sub
+
+    ''' <summary>
+    ''' Shows an HTML report, or a document file, in a window of its own (modal when asked).
+    ''' </summary>
+    Public Sub ShowHtmlReport(ByVal html As String, ByVal modal As Boolean)
+        Dim browser As New WebBrowser With {.Dock = DockStyle.Fill}
+        AppHelper.LoadHtmlIntoBrowser(browser, html)
+        ShowInWindow(browser, String.Empty, modal)
+    End Sub
+
+    Public Sub ShowDocument(ByVal filePath As String, ByVal modal As Boolean)
+        Dim browser As New WebBrowser With {.Dock = DockStyle.Fill}
+        browser.Navigate(filePath)
+        ShowInWindow(browser, IO.Path.GetFileName(filePath), modal)
+    End Sub
+
+    Private Sub ShowInWindow(ByVal content As Control, ByVal caption As String, ByVal modal As Boolean)
+        Dim window As New XtraForm With {.Text = caption, .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterScreen}
+        window.Controls.Add(content)
+        If modal Then window.ShowDialog() Else window.Show()
+    End Sub
+
+    ''' <summary>
+    ''' RunFormAsync for one record (no second id), keeping what it built in LastResult: whether it
+    ''' succeeded, the XML it wrote (FolderPath) and the record's data (Data), which the signature
+    ''' requests read afterwards.
+    ''' </summary>
+    Public Async Function RunFormWithOptionsAsync(form As XtraForm, silent As Boolean, id As Integer, saveFile As Boolean, showAlert As Boolean, requestMemo As MemoEdit, responseMemo As MemoEdit, send As Boolean, statusEdit As TextEdit, mode As Byte, logMemo As MemoEdit, keepOpen As Boolean, keepData As Boolean, retries As Integer) As Task(Of Boolean)
+        LastResult = New ReportOptions
+        Dim xmlMemo As MemoEdit = If(requestMemo, New MemoEdit)
+        LastResult.Success = Await RunFormAsync(form, silent, id, 0, saveFile, showAlert, xmlMemo, responseMemo, send, statusEdit, mode, logMemo)
+        LastResult.FolderPath = xmlMemo.Text
+        If Not LastResult.Success Then LastResult.FileName = If(statusEdit IsNot Nothing, statusEdit.Text, String.Empty)
+        If keepData Then LastResult.Data = LoadReportDataSet(id, False, mode)
+        Return LastResult.Success
+    End Function
+
+    ''' <summary>
+    ''' Loads a record's header table and the company settings table, from SQL Server or from the
+    ''' local file as DataAccess.IsDirty chooses. Returns Nothing when the record has no row or on
+    ''' any error; showMessages decides whether a message box says so.
+    ''' </summary>
+    Public Function LoadReportDataSet(recordId As Integer, showMessages As Boolean, mode As Byte) As DataSet
+        Dim data As New DataSet
+        Try
+            AppHelper.LastReportPath = String.Format(CallerVerifier.GetString2(-1144472855), recordId)
+            If DataAccess.IsDirty Then
+                DataAccess.ReopenConnection(DataAccess.Connection)
+                Dim adapter As New SqlClient.SqlDataAdapter(AppHelper.LastReportPath, DataAccess.Connection)
+                adapter.Fill(data, CallerVerifier.GetString2(-1144459750))
+                adapter.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
+                adapter.Fill(data, CallerVerifier.GetString2(-1144106252))
+            Else
+                DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
+                Dim adapter As New OleDb.OleDbDataAdapter(AppHelper.LastReportPath, DataAccess2.ConnectionString)
+                adapter.Fill(data, CallerVerifier.GetString2(-1144459750))
+                adapter.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
+                adapter.Fill(data, CallerVerifier.GetString2(-1144106252))
+            End If
+            If data.Tables(CallerVerifier.GetString2(-1144459750)).Rows.Count = 0 Then
+                If showMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1144473566), CallerVerifier.GetString2(-1144043329), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return Nothing
+            End If
+            DataAccess.FillNullColumnsWithDefaults(data.Tables(CallerVerifier.GetString2(-1144459750)).Rows(0), False)
+            DataAccess.FillNullColumnsWithDefaults(data.Tables(CallerVerifier.GetString2(-1144106252)).Rows(0), False)
+            Return data
+        Catch ex As Exception
+            If showMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1144042514) & ex.Message.ToString, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return Nothing
+        End Try
+    End Function
 
     ''' <summary>
     ''' The UTF-8 bytes are read back with the system ANSI code page, so every non-ASCII character
@@ -637,12 +775,12 @@ Partial Module DataImporter
             ' ContentLength must be set before GetRequestStream is called.
             request.ContentLength = requestBytes.Length
 
-            requestStream = request.requestStream
+            requestStream = request.GetRequestStream()
             requestStream.Write(requestBytes, 0, requestBytes.Length)
             requestStream.Close()
 
             responseText = String.Empty
-            response = CType(request.response, HttpWebResponse)
+            response = CType(request.GetResponse(), HttpWebResponse)
             responseReader = New IO.StreamReader(response.GetResponseStream())
 
             Using responseReader

@@ -4,6 +4,26 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
 Partial Public NotInheritable Class DataImporter2
+    ' The auto-update's settings names, folder and trigger file, and its messages. Their text is
+    ' not in the source, so each holds its own name; the archive extension and the message spacer
+    ' are what their names say.
+    Private Const AU_KEY As String = "AU_KEY"
+    Private Const AUT_SUB_KEY As String = "AUT_SUB_KEY"
+    Private Const AUT_FLDR As String = "AUT_FLDR"
+    Private Const AU_TRIGER_FILE As String = "AU_TRIGER_FILE"
+    Private Const EXT_ZIP As String = ".zip"
+    Private Const SPACER As String = " "
+    Private Const RES_DXB_BEGIN_DOWNLOAD As String = "RES_DXB_BEGIN_DOWNLOAD"
+    Private Const RES_DXB_E10_1 As String = "RES_DXB_E10_1"
+    Private Const RES_DXB_E8 As String = "RES_DXB_E8"
+    Private Const RES_DXB_ERR_COPYING_FILES_FAILED As String = "RES_DXB_ERR_COPYING_FILES_FAILED"
+    Private Const RES_DXB_ERR_CORRUPTED_ZIP As String = "RES_DXB_ERR_CORRUPTED_ZIP"
+    Private Const RES_DXB_ERR_FILE_UNZIPPING_FAILED As String = "RES_DXB_ERR_FILE_UNZIPPING_FAILED"
+    Private Const RES_DXB_ERR_SETTING_FILES As String = "RES_DXB_ERR_SETTING_FILES"
+    Private Const RES_DXB_FILES_COPIED_SUCSESFULLY As String = "RES_DXB_FILES_COPIED_SUCSESFULLY"
+    Private Const RES_DXB_FILES_DELETED_SUCSESFULLY As String = "RES_DXB_FILES_DELETED_SUCSESFULLY"
+    Private Const RES_DXB_FILES_UNZIPPED_SUCSESFULLY As String = "RES_DXB_FILES_UNZIPPED_SUCSESFULLY"
+    Private Const RES_DXB_FILE_DELETED_SUCCESFULLY As String = "RES_DXB_FILE_DELETED_SUCCESFULLY"
 #Region "ファイル取得"
     ''' <summary>
     ''' ファイル一覧を取得する

@@ -527,6 +527,14 @@ Public NotInheritable Class DatabaseHelper
             Return String.Empty
         End Try
     End Function
+    ''' <summary>
+    ''' GetNextNumber under the name the purchase and sync code read it by.
+    ''' </summary>
+    Public Shared ReadOnly Property nextNumber As Integer
+        Get
+            Return CInt(GetNextNumber())
+        End Get
+    End Property
     Public Shared Function GetNextNumber() As String
         Try
             Return Convert.ToInt32(DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1144140204), CallerVerifier.GetString2(-1144140276)))

@@ -392,31 +392,31 @@ Partial Module DatabaseScripts
 			Querys.Add(CallerVerifier.GetString2(-1144636817))
 
 			Querys.Add(CallerVerifier.GetString2(-1144636877))
-			FillFullSyncScripts(Querys)
+			AddScriptGroup1(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144636473))
 			Querys.Add(CallerVerifier.GetString2(-1144392329))
-			FillStatusSyncScripts(Querys)
+			AddScriptGroup2(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144636635))
 			Querys.Add(CallerVerifier.GetString2(-1144392063))
-			FillRegistryUpdateScripts(Querys)
+			AddScriptGroup3(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144636227))
 			Querys.Add(CallerVerifier.GetString2(-1144391727))
-			FillComPatchScripts(Querys)
+			AddScriptGroup4(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144636387))
 			Querys.Add(CallerVerifier.GetString2(-1144391913))
-			FillFullUpgradeScripts(Querys)
+			AddScriptGroup5(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144636002))
 			Querys.Add(CallerVerifier.GetString2(-1144391598))
-			FillSqlUpgradeScripts(Querys)
+			AddScriptGroup6(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144636132))
 			Querys.Add(CallerVerifier.GetString2(-1144391280))
-			FillStandardUpdateScripts(Querys)
+			AddScriptGroup7(Querys)
 
 			Querys.Add(CallerVerifier.GetString2(-1144635759))
 			Querys.Add(CallerVerifier.GetString2(-1144390956))

@@ -343,6 +343,36 @@ Partial Module FormLauncher
     Public NotInheritable Class FlagHolder
         Public Property IsActive As Boolean = False
         Public Property Caption As String
+
+        ' The outcome of a save (IsActive) and its message or new id (Caption), under the names
+        ' SaveEntryLine and its callers use.
+        Public Sub SetStatus(ByVal value As Boolean)
+            IsActive = value
+        End Sub
+
+        Public Sub SetStatus(ByVal value As String)
+            Caption = value
+        End Sub
+
+        Public Function odb() As Boolean
+            Return IsActive
+        End Function
+
+        Public Function cnmf() As String
+            Return Caption
+        End Function
+
+        Public ReadOnly Property Succeeded As Boolean
+            Get
+                Return IsActive
+            End Get
+        End Property
+
+        Public ReadOnly Property ErrorMessage As String
+            Get
+                Return Caption
+            End Get
+        End Property
     End Class
 
     Public NotInheritable Class FormatSettings
@@ -374,5 +404,109 @@ Partial Module FormLauncher
         Public Property TimeoutSeconds As Integer = 0
         Public Property IsDirty As Boolean = False
         Public Property TagLabel As String = String.Empty
+
+        ' The values of one entry line that SaveEntryLine writes, read through the accessors below.
+        ' The document import sets them through setters whose names are all that is left of them
+        ' (odx, ody, ...): each is joined to the value its argument's type and order fit.
+        Private _priceListRow As DataRow
+        Private _customerId, _priceListId, _vatSource, _categoryId, _entryNumber, _chequeDate, _chequeNumber, _bankId, _safeId, _affairId, _projectId As Integer
+        Private _descriptionSuffix As String = String.Empty
+        Private _vatColumnName As String = String.Empty
+        Private _customerLanguage As String = String.Empty
+        Private _vatRateOverride As Decimal = -1D
+        Private _priceIncludesVat As Boolean
+        Private _amount, _quantity As Decimal
+
+        Public Function PriceListRow() As DataRow
+            Return _priceListRow
+        End Function
+        Public Sub SetPriceListRow(ByVal row As DataRow)
+            _priceListRow = row
+        End Sub
+        Public Function CustomerId() As Integer
+            Return _customerId
+        End Function
+        Public Function PriceListId() As Integer
+            Return _priceListId
+        End Function
+        Public Function DescriptionSuffix() As String
+            Return _descriptionSuffix
+        End Function
+        Public Function VatRateOverride() As Decimal
+            Return _vatRateOverride
+        End Function
+        Public Function VatSource() As Integer
+            Return _vatSource
+        End Function
+        Public Function VatColumnName() As String
+            Return _vatColumnName
+        End Function
+        Public Function PriceIncludesVat() As Boolean
+            Return _priceIncludesVat
+        End Function
+        Public Function Amount() As Decimal
+            Return _amount
+        End Function
+        Public Function Quantity() As Decimal
+            Return _quantity
+        End Function
+        Public Function CategoryId() As Integer
+            Return _categoryId
+        End Function
+        Public Function EntryNumber() As Integer
+            Return _entryNumber
+        End Function
+        Public Function ChequeDate() As Integer
+            Return _chequeDate
+        End Function
+        Public Function ChequeNumber() As Integer
+            Return _chequeNumber
+        End Function
+        Public Function BankId() As Integer
+            Return _bankId
+        End Function
+        Public Function SafeId() As Integer
+            Return _safeId
+        End Function
+        Public Function AffairId() As Integer
+            Return _affairId
+        End Function
+        Public Function ProjectId() As Integer
+            Return _projectId
+        End Function
+        Public Function CustomerLanguage() As String
+            Return _customerLanguage
+        End Function
+
+        ' The import's setters: the price list row and the new document's number, the line's
+        ' category and customer, its quantity, VAT rate and amount, whether the price includes VAT,
+        ' and the description suffix.
+        Public Sub odx(ByVal row As DataRow)
+            _priceListRow = row
+        End Sub
+        Public Sub odx(ByVal documentNumber As Integer)
+            _entryNumber = documentNumber
+        End Sub
+        Public Sub ody(ByVal category As Integer)
+            _categoryId = category
+        End Sub
+        Public Sub odx(ByVal lineQuantity As Decimal)
+            _quantity = lineQuantity
+        End Sub
+        Public Sub ody(ByVal vatRate As Decimal)
+            _vatRateOverride = vatRate
+        End Sub
+        Public Sub ody(ByVal includesVat As Boolean)
+            _priceIncludesVat = includesVat
+        End Sub
+        Public Sub odz(ByVal lineAmount As Decimal)
+            _amount = lineAmount
+        End Sub
+        Public Sub oee(ByVal customer As Integer)
+            _customerId = customer
+        End Sub
+        Public Sub oea(ByVal suffix As String)
+            _descriptionSuffix = suffix
+        End Sub
     End Class
 End Module

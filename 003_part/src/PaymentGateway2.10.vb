@@ -66,8 +66,8 @@ Partial Module PaymentGateway2
 
                     ' The parsed response is also kept in the module-level field. A null result
                     ' makes .Id throw, which the catch below turns into an empty return.
-                    execPayloadIDBolt = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseText, JsonSettings)
-                    Return execPayloadIDBolt.Id
+                    LastAuthCodeResponse = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseText, JsonSettings)
+                    Return LastAuthCodeResponse.Id
                 Catch ReadError As Exception
                     LastError = ReadError
                 End Try

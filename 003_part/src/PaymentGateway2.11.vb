@@ -146,7 +146,7 @@ LabGetData:
 
         Try
             Dim response As ResultItem = Nothing
-            response = Await GetSummaryAsync(transactionId, pos)
+            response = Await FetchPaymentAsync(transactionId, pos)
             ' Either lookup coming back empty ends the call with its own alert and Nothing, so
             ' callers get Nothing for "not found" as well as for exceptions.
             If response Is Nothing Then

@@ -24,11 +24,11 @@ Partial Module PaymentGateway2
             End If
             Await DataImporter.RunFormWithOptionsAsync(Nothing, False, Index, False, True, Nothing, Nothing, False, Nothing, 2, Nothing, False, True, 0)
             If Not DataImporter.LastResult.Success Then
-                Result4.MessageBack = CallerVerifier.GetString2(-1144005820) & DataImporter.LastResult.ErrorText
+                Result4.MessageBack = CallerVerifier.GetString2(-1144005820) & DataImporter.LastResult.FileName
                 Result4.Result = False
                 Return Result4
             End If
-            Dim Data As DataSet = DataImporter.LastResult.ResultData
+            Dim Data As DataSet = DataImporter.LastResult.Data
             If Data Is Nothing Then
                 Result4.MessageBack = CallerVerifier.GetString2(-1144005848) & CStr(Index) & CallerVerifier.GetString2(-1144005850)
                 Result4.Result = False
@@ -232,7 +232,7 @@ Partial Module PaymentGateway2
                 Record.invoiceTypeCode = Token
                 Record.sellerBranch = CStr(Data.Tables(CallerVerifier.GetString2(-1144106252)).Rows(0)(CallerVerifier.GetString2(-1144098548)))
                 Record.terminalId = TableName
-                Record.nspProtocol = ParseResultByKeyAsync(Version2).ToUpper
+                Record.nspProtocol = GetNspCode(Version2).ToUpper
                 If InvoiceModels.Settings.Ylida_URLsign Is Nothing Then
                     Result4.MessageBack = CallerVerifier.GetString2(-1144020086)
                     Result4.Result = False
@@ -434,11 +434,11 @@ Partial Module PaymentGateway2
                 ' returned as SignatureTimestamp, so both always carry the same time.
                 Route.recstamp = Format(Now, CallerVerifier.GetString2(-1144020386))
                 ' This reads the XML from the load done at the start of the method.
-                Route.MyDataXml = DataImporter.LastResult.XmlText
+                Route.MyDataXml = DataImporter.LastResult.FolderPath
                 Policy.document = Route
                 Policy.Signature_Response = Nothing
 
-                Dim NspCode As String = ParseResultByKeyAsync(Version2)
+                Dim NspCode As String = GetNspCode(Version2)
                 Dim RetryClient = New HttpClient()
                 Dim RetryMessage As New HttpRequestMessage(HttpMethod.Post, InvoiceModels.Settings.ESKAP_createSignature & CallerVerifier.GetString2(-1144019250) & NspCode)
                 RetryMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))

@@ -17,7 +17,7 @@ Partial Module PaymentGateway2
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             ' The configuration is loaded only when its Nexi section is still missing.
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
-            Await SetVisibleAsync(True)
+            Await RefreshCustomerTokenAsync(True)
             Dim lastError As Exception = Nothing
             Dim json As String = String.Empty
             Dim results As New List(Of ResultItem)

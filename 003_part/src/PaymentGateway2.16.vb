@@ -222,7 +222,7 @@ Partial Module PaymentGateway2
 
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
 
-            Await SetVisibleAsync(True)
+            Await RefreshCustomerTokenAsync(True)
 
             Dim client As New System.Net.Http.HttpClient()
 

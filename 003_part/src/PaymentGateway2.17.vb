@@ -18,7 +18,7 @@ Partial Module PaymentGateway2
                 Return Nothing
             End If
 
-            Dim gSummary As ResultItem = Await GetSummaryAsync(id, Label)
+            Dim gSummary As ResultItem = Await FetchPaymentAsync(id, Label)
             If gSummary Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014828), 10000)
                 Return Nothing

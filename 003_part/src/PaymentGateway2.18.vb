@@ -38,7 +38,7 @@ Partial Module PaymentGateway2
                 ' The access token alone is renewed when it is 1 hour old or expires within 5
                 ' minutes.
                 If intervalAccess.TotalHours >= 1 Or Date.Compare(expiredAccessTime.AddMinutes(-5), Date.Now) < 0 Or forceRefresh Then
-                    Dim newToken = Await PaymentGateway2.ReadTextByKeyAsync(PaymentGateway2.CachedConfig.EPay.POS_TokenRefreshCustomer, Nothing)
+                    Dim newToken = Await PaymentGateway2.ReadTextByTagAsync(PaymentGateway2.CachedConfig.EPay.POS_TokenRefreshCustomer, Nothing)
                     ' An empty answer from the refresh-token exchange falls back to a full refresh
                     ' instead of storing an empty access token.
                     If newToken = String.Empty Then

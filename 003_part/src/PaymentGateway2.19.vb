@@ -77,7 +77,7 @@ Partial Friend Module PaymentGateway2
             End If
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost, GetType(WaitForm), True, True, False)
-            Await SetVisibleAsync(True)
+            Await RefreshCustomerTokenAsync(True)
 
             Dim client As New HttpClient()
             Dim request As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144014690) & transactionId)

@@ -46,14 +46,14 @@ Partial Module PaymentGateway2
             ' ContentLength must be set before GetRequestStream and must equal the UTF-8 byte
             ' count, not the character count.
             request.ContentLength = requestBytes.Length
-            Dim requestStream As Stream = request.requestStream
+            Dim requestStream As Stream = request.GetRequestStream()
             requestStream.Write(requestBytes, 0, requestBytes.Length)
             requestStream.Close()
 
             Dim responseText As String = String.Empty
             ' A non-success status throws here and ends in the Catch fallback.
-            Dim response As HttpWebResponse = CType(request.Response, HttpWebResponse)
-            Using reader As New StreamReader(response.ResponseStream)
+            Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
+            Using reader As New StreamReader(response.GetResponseStream())
                 responseText = reader.ReadToEnd()
                 Dim result As TransactionModels.ProcessedTransactionsResult = JsonConvert.DeserializeObject(Of TransactionModels.ProcessedTransactionsResult)(responseText, JsonSettings)
                 ' If the body deserializes to Nothing, this line throws and the Catch returns the
@@ -88,7 +88,7 @@ Partial Module PaymentGateway2
             ElseIf sinceRefresh.Days > 29 Or DateTime.Compare(refreshExpiry.AddMinutes(-5), DateTime.Now) < 0 Or force Then
                 Await RunShutdownAsync()
             ElseIf sinceAccess.TotalHours >= 8 Or DateTime.Compare(accessExpiry.AddMinutes(-5), DateTime.Now) < 0 Or force Then
-                Dim newToken As String = Await ReadTextByIdAsync(CachedConfig.Nexi.POS_TokenRefreshCustomer, Nothing)
+                Dim newToken As String = Await RefreshNexiTokenAsync(CachedConfig.Nexi.POS_TokenRefreshCustomer, Nothing)
                 ' An empty or Nothing token means renewal failed.
                 If newToken = String.Empty Then
                     Await RunShutdownAsync()
@@ -153,7 +153,7 @@ Partial Module PaymentGateway2
     Friend Async Function GetTransactionByTagAsync(ByVal resource As String, ByVal terminalId As String) As Task(Of TransactionResult2)
         Try
             Dim summary As ResultItem = Nothing
-            summary = Await GetSummaryByKeyAsync(resource, terminalId)
+            summary = Await GetRecordAsync3(resource, terminalId)
             If summary Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014828), 10000)
                 Return Nothing
@@ -162,7 +162,7 @@ Partial Module PaymentGateway2
             Dim transaction As TransactionResult = Nothing
             ' resource is overwritten; the detail key is a fixed prefix plus summary.Transaction.
             resource = CallerVerifier.GetString2(-1144014377) + summary.Transaction
-            transaction = Await GetRecordByKeyAsync(resource, terminalId)
+            transaction = Await GetRecordAsync2(resource, terminalId)
             If transaction Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014765), 10000)
                 Return Nothing

@@ -246,7 +246,7 @@ Partial Module PaymentGateway2
             ' CachedConfig itself must already be set. Only a missing Nexi section triggers a
             ' reload.
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
-            Await SetVisibleAsync(True)
+            Await RefreshCustomerTokenAsync(True)
             If CachedConfig.Nexi.POS_TokenAccessCustomer = String.Empty Then
                 GridHelper.ShowErrorAlert("", 5000)
                 Return String.Empty
@@ -281,10 +281,10 @@ Partial Module PaymentGateway2
             Try
                 ResponseBody = Await HttpResponse.Content.ReadAsStringAsync()
                 If BoxIn IsNot Nothing Then BoxIn.Text = ResponseBody
-                AuthCodeResult = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseBody, JsonSettings)
+                LastAuthCodeResponse = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseBody, JsonSettings)
                 ' A reply that deserializes to Nothing makes this line throw. The inner handler
                 ' catches it and the method returns an empty string.
-                Return AuthCodeResult.Id
+                Return LastAuthCodeResponse.Id
             Catch ParseError As Exception
                 LastError = ParseError
             End Try
@@ -298,7 +298,7 @@ Partial Module PaymentGateway2
 
     ''' <summary>
     ''' Renews the Mellon tokens. The checks run in order: a forced refresh or a stale refresh token
-    ''' triggers a full restart via RunStartupAsync; otherwise a stale access token is renewed with
+    ''' triggers a full restart via LoginMellonCustomerAsync; otherwise a stale access token is renewed with
     ''' the refresh token.
     ''' </summary>
     Public Async Function SetEnabledAsync(ForceRefresh As Boolean) As Task
@@ -308,25 +308,25 @@ Partial Module PaymentGateway2
             ' days 23 hours does not trigger it; 30 days does.
             Dim AccessAge As TimeSpan = Now.Subtract(CachedConfig.Mellon.POS_TokenAccessCustomerTime)
             Dim RefreshAge As TimeSpan = Now.Subtract(CachedConfig.Mellon.POS_TokenRefreshCustomerTime)
-            ' Both expiries default to 100 days ago. If ParseTokenExpiry throws on the first call,
+            ' Both expiries default to 100 days ago. If GetTokenExpiry throws on the first call,
             ' both stay in the past, so the refresh branch runs.
             Dim AccessTime As DateTime = DateTime.Now.AddDays(-100)
             Dim RefreshTime As DateTime = DateTime.Now.AddDays(-100)
             Try
-                AccessTime = ParseTokenExpiry(CachedConfig.Mellon.POS_TokenAccessCustomer)
-                RefreshTime = ParseTokenExpiry(CachedConfig.Mellon.POS_TokenRefreshCustomer)
+                AccessTime = GetTokenExpiry(CachedConfig.Mellon.POS_TokenAccessCustomer)
+                RefreshTime = GetTokenExpiry(CachedConfig.Mellon.POS_TokenRefreshCustomer)
             Catch AccessError As Exception
             End Try
             If ForceRefresh Then
-                Await RunStartupAsync()
+                Await LoginMellonCustomerAsync()
             ElseIf RefreshAge.Days > 29 Or DateTime.Compare(RefreshTime.AddMinutes(-5), DateTime.Now) < 0 Then
-                Await RunStartupAsync()
+                Await LoginMellonCustomerAsync()
             ElseIf AccessAge.TotalHours >= 8 Or DateTime.Compare(AccessTime.AddMinutes(-5), DateTime.Now) < 0 Or ForceRefresh Then
                 Dim NewAccessToken As String = Await ReadTextAsync(CachedConfig.Mellon.POS_TokenRefreshCustomer, Nothing)
                 ' An empty reply from ReadTextAsync means the refresh token did not work, so the
                 ' code falls back to the full startup.
                 If NewAccessToken = String.Empty Then
-                    Await RunStartupAsync()
+                    Await LoginMellonCustomerAsync()
                 Else
                     CachedConfig.Mellon.POS_TokenAccessCustomer = NewAccessToken
                     ' The local-clock stamp feeds the 8-hour AccessAge check on the next call.

@@ -106,7 +106,7 @@ Partial Module PaymentGateway2
                                 End If
                             End If
                         Else
-                            If ResponseMemo IsNot Nothing Then ResponseMemo.Text = ReturnDoneMsg(ResponseData.Result)
+                            If ResponseMemo IsNot Nothing Then ResponseMemo.Text = GetShipmentLabel(ResponseData.Result)
                         End If
 
                     End If
@@ -155,7 +155,7 @@ Partial Module PaymentGateway2
     Public Async Function GetTransactionByRefAsync(_transactionReference As String, _merchantKey As String) As Task(Of TransactionResult2)
         Try
             Dim _initialResult As ResultItem = Nothing
-            _initialResult = Await GetSummaryByIdAsync(_transactionReference, _merchantKey)
+            _initialResult = Await Nexi_Get_First_Result(_transactionReference, _merchantKey)
             If _initialResult Is Nothing Then GridHelper.ShowTimedAlert("", 10000) : Return Nothing
 
             Dim _detailResult As TransactionResult = Nothing

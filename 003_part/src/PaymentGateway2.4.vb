@@ -102,7 +102,7 @@ Partial Module PaymentGateway2
 
             ' Result2 provides ProvidersData for every later step. It is used for the request
             ' body, the Viva signature fields, the record text and the final signature check.
-            Result2 = Await RequestProviderSignatureAsync(Timeout2, RetryCount, LineCount, ReadLength, ProxyConfig)
+            Result2 = Await APIE_2_ESKAPE_Noncash_Create_Model(Timeout2, RetryCount, LineCount, ReadLength, ProxyConfig)
             If Not Result2.Result Then
                 If LogMemo IsNot Nothing Then LogMemo.Text = Result2.JSON_Text
                 If ResponseMemo IsNot Nothing Then ResponseMemo.Text = Result2.MessageBack
@@ -172,7 +172,7 @@ Partial Module PaymentGateway2
                         UseProxy = False
                         Exit Try
                     End If
-                    Await SetVisibleAsync(ProxyConfig.POS_1155_NewToken)
+                    Await RefreshCustomerTokenAsync(ProxyConfig.POS_1155_NewToken)
                     If StatusLabel IsNot Nothing Then
                         StatusLabel.Text = CallerVerifier.GetString2(-1144017810)
                         Picture.Image = ImageResources.GetBitmap1162()
@@ -304,7 +304,7 @@ Partial Module PaymentGateway2
 
                         ' Only Status 3 with Result 1 sets UseProxy True. Status 1 or 2 with
                         ' Result 5 is recorded by CustomerReference but still returns False. Every
-                        ' other combination only appends DescribeResultCode to the reply.
+                        ' other combination only appends GetShipmentLabel to the reply.
                         If LastResponse.Status = 3 Then
                             If LastResponse.Result = 1 Then
                                 ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017223)
@@ -365,7 +365,7 @@ Partial Module PaymentGateway2
                                     End If
                                 End If
                             ElseIf ResponseMemo IsNot Nothing Then
-                                ResponseMemo.Text &= DescribeResultCode(LastResponse.Result)
+                                ResponseMemo.Text &= GetShipmentLabel(LastResponse.Result)
                             End If
                         ElseIf LastResponse.Status = 1 Or LastResponse.Status = 2 Then
                             If LastResponse.Result = 5 Then
@@ -401,10 +401,10 @@ Partial Module PaymentGateway2
                                     End If
                                 End If
                             ElseIf ResponseMemo IsNot Nothing Then
-                                ResponseMemo.Text &= DescribeResultCode(LastResponse.Result)
+                                ResponseMemo.Text &= GetShipmentLabel(LastResponse.Result)
                             End If
                         ElseIf ResponseMemo IsNot Nothing Then
-                            ResponseMemo.Text &= DescribeResultCode(LastResponse.Result)
+                            ResponseMemo.Text &= GetShipmentLabel(LastResponse.Result)
                         End If
                     End If
 
@@ -487,12 +487,12 @@ Partial Module PaymentGateway2
                 ' request body is sent.
                 Dim Cache As CacheEntry = ResolveProviderId(Result2.ProvidersData.ProviderId)
                 If Not Cache.GetFlag() Then
-                    If LogMemo IsNot Nothing Then LogMemo.Text = Cache.Label
-                    If ResponseMemo IsNot Nothing Then ResponseMemo.Text = Cache.Label
+                    If LogMemo IsNot Nothing Then LogMemo.Text = Cache.GetLabel()
+                    If ResponseMemo IsNot Nothing Then ResponseMemo.Text = Cache.GetLabel()
                     UseProxy = False
                     Exit Try
                 End If
-                Connection.aadeProviderId = Cache.Label
+                Connection.aadeProviderId = Cache.GetLabel()
                 Connection.aadeProviderSignatureData = Result2.ProvidersData.Uid
                 Connection.aadeProviderSignature = Result2.ProvidersData.Signature
                 If Offset > 0 Then
@@ -510,7 +510,7 @@ Partial Module PaymentGateway2
                 ' ContentLength must be the UTF-8 byte count, not the character count, and it must
                 ' be set before GetRequestStream. For example, "é" is one character but two bytes.
                 WebRequest.ContentLength = Buffer.Length
-                Dim ResponseStream As Stream = WebRequest.requestStream
+                Dim ResponseStream As Stream = WebRequest.GetRequestStream()
                 ResponseStream.Write(Buffer, 0, Buffer.Length)
                 ResponseStream.Close()
 
@@ -524,8 +524,8 @@ Partial Module PaymentGateway2
                     ' HttpWebRequest.GetResponse throws a WebException for error statuses. The
                     ' error body then goes to Boundary in the catch below, and UseProxy stays
                     ' False.
-                    Dim WebResponse As HttpWebResponse = CType(WebRequest.Response, HttpWebResponse)
-                    Using ResponseReader As New StreamReader(WebResponse.ResponseStream)
+                    Dim WebResponse As HttpWebResponse = CType(WebRequest.GetResponse(), HttpWebResponse)
+                    Using ResponseReader As New StreamReader(WebResponse.GetResponseStream())
                         Boundary = ResponseReader.ReadToEnd()
                         ' Polling starts only when the first reply body is empty. A non-empty body
                         ' is only shown in ResponseMemo and leaves UseProxy False, so an immediate
@@ -629,7 +629,7 @@ Partial Module PaymentGateway2
                         ' timeout or connection failure. Reading it then throws, and the exception
                         ' message is shown instead.
                         Dim FailedResponse As HttpWebResponse = CType(WebFailure.Response, HttpWebResponse)
-                        Dim FailedStream As Stream = FailedResponse.ResponseStream
+                        Dim FailedStream As Stream = FailedResponse.GetResponseStream()
                         Dim FailedReader As New StreamReader(FailedStream)
                         Boundary = FailedReader.ReadToEnd()
                     Catch ReadError As Exception

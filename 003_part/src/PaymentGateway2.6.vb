@@ -88,7 +88,7 @@ Partial Friend Module PaymentGateway2
 
             'Εγινε Εγκριση Συναλλαγής
             ordr = Nothing
-            ordr = Await GetSummaryByIdAsync(Key, TransactionId)
+            ordr = Await Nexi_Get_First_Result(Key, TransactionId)
             If ordr Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014828), 10000)
                 Return Nothing

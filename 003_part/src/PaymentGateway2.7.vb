@@ -108,7 +108,7 @@ Partial Module PaymentGateway2
             Dim tokenResult As New PaymentResponse()
             ' If no token comes back, the stored tokens and their times stay unchanged and nothing
             ' is saved.
-            tokenResult = Await ProcessRequestByIdAsync(customerCredentials, Nothing)
+            tokenResult = Await ProcessRequestAsync(customerCredentials, Nothing)
 
             If tokenResult IsNot Nothing Then
                 CachedConfig.Nexi.POS_TokenAccessCustomer = tokenResult.access
@@ -149,7 +149,7 @@ Partial Module PaymentGateway2
 
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
 
-            Await SetVisibleAsync(True)
+            Await RefreshCustomerTokenAsync(True)
 
             Dim fetchError As Exception = Nothing
             Dim responseJson As String = String.Empty

@@ -173,7 +173,7 @@ Partial Module PaymentGateway2
         Try
 
             Dim Transaction3 As TransactionResult = Nothing
-            Transaction3 = Await GetRecordByKeyAsync(TransactionId2, AccessKey)
+            Transaction3 = Await GetRecordAsync2(TransactionId2, AccessKey)
 
             If Transaction3 Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014765), 10000)
@@ -181,7 +181,7 @@ Partial Module PaymentGateway2
             End If
 
             Dim Summary As ResultItem = Nothing
-            Summary = Await GetSummaryByKeyAsync(TransactionId2, AccessKey)
+            Summary = Await GetRecordAsync3(TransactionId2, AccessKey)
 
             If Summary Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014828), 10000)
@@ -232,7 +232,7 @@ Partial Module PaymentGateway2
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
 
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
-            Await SetVisibleAsync(True)
+            Await RefreshCustomerTokenAsync(True)
 
             Dim FetchError As Exception = Nothing
             Dim ResponseBody As String = String.Empty

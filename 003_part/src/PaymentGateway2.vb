@@ -2,6 +2,76 @@ Partial Module PaymentGateway2
     Public JsonSettings As Newtonsoft.Json.JsonSerializerSettings
     Public CachedConfig As PaymentGateway2.PosConfig
     Public LastResponse As PaymentGateway2.TransactionResult2
+    ' The last replies of the providers' token and payment calls, and the payment request being sent.
+    Public LastAuthCodeResponse As AuthCodeResponse
+    Public LastPaymentResponse As PaymentResponse
+    Public execPayloadPage As TerminalPage
+    Public CurrentPaymentRequest As PaymentRequest
+    ' When the terminal session's polling started.
+    Public PollStartedAt As Date
+    ' The card-terminal module's licence state: no key sets it, so it stays 0 and
+    ' ProcessCardPaymentAsync refuses every payment.
+    Public PosModuleState As Integer = 0
+    ' How many repairs of the installed package the licence still allows, as LicenseManager reads it.
+    Public AvailableRepairs As Integer
+
+    ''' <summary>
+    ''' The expiry (exp claim) of a provider's JWT access or refresh token, as local time.
+    ''' </summary>
+    Public Function GetTokenExpiry(ByVal token As String) As Date
+        Dim payload As String = token.Split("."c)(1).Replace("-"c, "+"c).Replace("_"c, "/"c)
+        payload = payload.PadRight(payload.Length + (4 - payload.Length Mod 4) Mod 4, "="c)
+        Dim claims = Newtonsoft.Json.Linq.JObject.Parse(System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(payload)))
+        Return UnixTimeToLocalDateTime(CDbl(claims("exp")) * 1000)
+    End Function
+
+    ''' <summary>
+    ''' A Unix time in milliseconds (the providers' signedAt) as local time.
+    ''' </summary>
+    Public Function UnixTimeToLocalDateTime(ByVal milliseconds As Double) As Date
+        Return New DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddMilliseconds(milliseconds).ToLocalTime()
+    End Function
+
+    ''' <summary>
+    ''' The status and result of a terminal's reply, as the payment log shows them.
+    ''' </summary>
+    Public Function DescribeTransaction(ByVal response As TransactionResult2) As String
+        Return "status : " & GetPaymentLabel(response.Status) & vbCrLf & "result : " & GetShipmentLabel(response.Result) & vbCrLf
+    End Function
+
+    ''' <summary>
+    ''' The NSP (signature provider) code sent with a signature request: the configured signature id.
+    ''' </summary>
+    Public Function GetNspCode(ByVal signatureId As Integer) As String
+        Return signatureId.ToString()
+    End Function
+
+    ''' <summary>
+    ''' Stand-in for the e-invoicing provider's registry (the provider codes, their AADE ids and the
+    ''' signature check), which is not in the source and can't be had here: every provider answers
+    ''' as unknown, no provider id resolves and no signature passes.
+    ''' </summary>
+    Public Function GetProviderCode(ByVal provider As Integer) As String
+        Return CallerVerifier.GetString2(-1144004860)
+    End Function
+
+    Public Function ResolveProviderId(ByVal providerId As Integer) As CacheEntry
+        Dim entry As New CacheEntry()
+        entry.SetLabel(NameOf(ResolveProviderId) & " " & providerId)
+        Return entry
+    End Function
+
+    Public Function CheckSignature(ByVal documentId As Integer, ByVal offset As Integer, ByVal providerCode As String, ByVal signature As String, ByVal policy As Object, ByVal record As Object, ByVal reason As String, ByVal memo As Object) As Boolean
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Stand-in for the card terminal's session service, like BootstrapHelper: the terminal can't be
+    ''' had here, so every session answers unavailable and the payment ends as failed.
+    ''' </summary>
+    Public Function GetSessionStatus(ByVal sessionId As String) As BootstrapHelper.ProgressReporter
+        Return New BootstrapHelper.ProgressReporter With {.sessionId = sessionId, .statusCode = Net.HttpStatusCode.ServiceUnavailable}
+    End Function
 
     Public Function BuildTransactionDetail(ByVal response As PaymentGateway2.TransactionResult2, ByVal rowId As Integer) As PaymentGateway2.PaymentRequest2
         Try

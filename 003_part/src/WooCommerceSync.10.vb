@@ -31,7 +31,7 @@ Partial Public NotInheritable Class WooCommerceSync
                 ' below throws and the whole run ends in the Catch.
                 Dim ParentRow As DataRow = AttributeTable.Rows.Find(CurrentRow(CallerVerifier.GetString2(-1144428399)))
                 If ParentRow(CallerVerifier.GetString2(-1143203453)) > 0 Then
-                    IdsToKeep.Add(FindWooCategoryId(CategoryTable, CStr(ParentRow(CallerVerifier.GetString2(-1143203453)))))
+                    IdsToKeep.Add(getRowRemoteCat(CategoryTable, CStr(ParentRow(CallerVerifier.GetString2(-1143203453)))))
                     IsRoot = False
                     Dim CurrentParentId As Integer = CInt(ParentRow(CallerVerifier.GetString2(-1143203453)))
                     Dim ChildId As Integer = CInt(CurrentRow(CallerVerifier.GetString2(-1144428399)))
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class WooCommerceSync
                                 ChildIndex = CurrentParentId
                                 CurrentParentId = CInt(ParentRow(CallerVerifier.GetString2(-1143203453)))
                                 IdPath.Add(CInt(ParentRow(CallerVerifier.GetString2(-1144428399))))
-                                IdsToKeep.Add(FindWooCategoryId(CategoryTable, CStr(ParentRow(CallerVerifier.GetString2(-1143203453)))))
+                                IdsToKeep.Add(getRowRemoteCat(CategoryTable, CStr(ParentRow(CallerVerifier.GetString2(-1143203453)))))
                             Else
                                 IsRoot = True
                             End If
@@ -63,12 +63,12 @@ Partial Public NotInheritable Class WooCommerceSync
                     ParentRow = AttributeTable.Rows.Find(IdPath(CurrentIndex))
                     If ParentRow IsNot Nothing Then
                         Dim CurrentCategory As ProductCategory = Nothing
-                        Dim Outcome As Integer = GetCategoryStatus(CategoryTable, Categories, ParentRow, CurrentCategory)
+                        Dim Outcome As Integer = catAlreadyExists(CategoryTable, Categories, ParentRow, CurrentCategory)
                         Dim CreatedCategory As ProductCategory
                         ' Only status 2 creates and only status 1 updates; any other status leaves
                         ' the category as it is.
                         If Outcome = 2 Then
-                            CreatedCategory = Await CreateCategoryAsync(WcObject, Categories, CategoryTable, ParentRow)
+                            CreatedCategory = Await add(WcObject, CategoryTable, ParentRow)
                             If CreatedCategory Is Nothing Then
                                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143794562) & ParentRow(CallerVerifier.GetString2(-1144249907)) & CallerVerifier.GetString2(-1143794593), 10000)
                                 ' A failed create stops the whole sync, so later rows are skipped;
@@ -82,10 +82,10 @@ Partial Public NotInheritable Class WooCommerceSync
                             ' Categories is passed to every later status check and create call in
                             ' this run.
                             Categories.Add(CreatedCategory)
-                            StoreCategoryMapping(CategoryTable, Categories, CreatedCategory)
+                            fillRowCat(CategoryTable, Categories, CreatedCategory)
                         ElseIf Outcome = 1 Then
-                            CreatedCategory = Await UpdateCategoryAsync(WcObject, Categories, CategoryTable, ParentRow, CurrentCategory)
-                            StoreCategoryMapping(CategoryTable, Categories, CreatedCategory)
+                            CreatedCategory = Await UploadCategoryImageAsync(WcObject, CategoryTable, ParentRow, CurrentCategory)
+                            fillRowCat(CategoryTable, Categories, CreatedCategory)
                             If CreatedCategory Is Nothing Then
                                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143794562) & ParentRow(CallerVerifier.GetString2(-1144249907)) & CallerVerifier.GetString2(-1143794198), 10000)
                                 Return AnyAdded

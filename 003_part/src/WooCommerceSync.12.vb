@@ -15,7 +15,7 @@ Partial Public NotInheritable Class WooCommerceSync
     ''' SecondaryStoreId. Returns False when both are zero, when the selection is empty, or on any
     ''' error.
     ''' </summary>
-    Private Shared Async Function UpdateQuantityAsync(Phase As Integer, SecondaryStoreId As Integer, IsRemote As Boolean, Status As Byte) As Task(Of Boolean)
+    Friend Shared Async Function UpdateQuantityAsync(Phase As Integer, SecondaryStoreId As Integer, IsRemote As Boolean, Status As Byte) As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then Return False
             If Phase = 0 And SecondaryStoreId = 0 Then Return False
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class WooCommerceSync
                     AllMatched = False
                     Dim MatchedRow = CategoryTable.Rows.Find(LocalRow.Item(CallerVerifier.GetString2(-1144428399)))
                     Dim CategoryToDelete As WooCommerceNET.WooCommerce.v3.ProductCategory = Nothing
-                    Dim DeleteResult As Byte = WooCommerceSync.FindMatchingCategory(CategoryListTable, CategoryList, MatchedRow, CategoryToDelete)
+                    Dim DeleteResult As Byte = WooCommerceSync.catAlreadyExists(CategoryListTable, CategoryList, MatchedRow, CategoryToDelete)
                     '
                     If CategoryToDelete Is Nothing Then Continue For
                     ' Force is True, so the category is removed permanently rather than moved

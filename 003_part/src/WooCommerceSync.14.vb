@@ -2,6 +2,9 @@ Imports WooCommerceNET
 Imports WooCommerceNET.WooCommerce.v3
 
 Partial Public NotInheritable Class WooCommerceSync
+    ' The web settings menu that SetFlagAsync opens when the shop settings are empty; no file
+    ' of the source fills it.
+    Friend Shared ContextMenu_Web As New ContextMenuStrip
 
     ''' <summary>
     ''' Creates one shop category from a local group row and returns the created category, or
@@ -10,7 +13,7 @@ Partial Public NotInheritable Class WooCommerceSync
     Private Shared Async Function add(ByVal wc As WCObject, ByVal codeVP As DataTable, Optional ByVal _dr As DataRow = Nothing) As Task(Of ProductCategory)
         Try
             Dim _model As New WooCommerceNET.WooCommerce.v2.ProductCategoryImage
-            _model = SyncProductCategory(_dr("id"), _dr("kodevp"))
+            _model = product_ProductCategoryImage(_dr("id"), _dr("kodevp"))
             Dim dat As New ProductCategory
             ' The image is attached only when the synced image has a name.
             If Not _model.name Is Nothing Then
@@ -23,7 +26,7 @@ Partial Public NotInheritable Class WooCommerceSync
             Dim toID As Integer = 0
             ' An idparent of zero or less leaves parent at 0, which makes it a top-level category;
             ' otherwise the shop ID is looked up in codeVP.
-            If _dr("idparent") > 0 Then toID = SearchIDFromKodeVP(codeVP, _dr("idparent")) 'manual
+            If _dr("idparent") > 0 Then toID = getRowRemoteCat(codeVP, _dr("idparent")) 'manual
             dat.parent = toID 'manual
             dat = Await wc.Category.Add(dat)
             Return dat
@@ -55,7 +58,7 @@ Partial Public NotInheritable Class WooCommerceSync
         End Try
     End Function
 
-    Public Shared Async Function GetAllProductCategory(ByVal showErrors As Boolean) As Task(Of Boolean)
+    Public Shared Async Function SetFlagAsync(ByVal showErrors As Boolean) As Task(Of Boolean)
         Try
             ' If any of the domain or the two keys is empty, no request is sent and the web
             ' settings menu opens.

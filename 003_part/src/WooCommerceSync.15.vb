@@ -157,18 +157,18 @@ Partial Public NotInheritable Class WooCommerceSync
             End If
 
             Dim Found As Boolean = True
-            Found = Await SyncProductAttributesAsync(WooObject, CategoryTable, ImageTable, LinkTable, ProductCategories)
+            Found = Await SyncCategoryTreeAsync(WooObject, CategoryTable, ImageTable, LinkTable, ProductCategories)
 
             Dim Names As New List(Of String)
             If CategoryTable IsNot Nothing Then
                 If CategoryTable.Rows.Count > 0 Then
                     For Each NameRow As DataRow In CategoryTable.Rows
-                        Names.Add(ImageAlreadyListed(LinkTable, NameRow(CallerVerifier.GetString2(-1144428399))))
+                        Names.Add(getRowRemoteCat(LinkTable, NameRow(CallerVerifier.GetString2(-1144428399))))
                     Next
                 End If
             End If
 
-            Dim VariationTable = BuildProductTable(LinkTable)
+            Dim VariationTable = getTableKey(LinkTable)
 
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost, GetType(WaitForm), True, True, False)
             Dim Tags As New List(Of ProductTag)

@@ -64,10 +64,10 @@ Partial Public NotInheritable Class WooCommerceSync
                         Dim candidate As ProductCategory = Nothing
                         ' A result of 2 creates the category, 1 updates it using the candidate
                         ' this call fills, and any other value leaves the row alone.
-                        Dim syncAction As Integer = GetSyncAction(productTable, categories, targetRow, candidate)
+                        Dim syncAction As Integer = catAlreadyExists(productTable, categories, targetRow, candidate)
                         Dim savedCategory As ProductCategory
                         If syncAction = 2 Then
-                            savedCategory = Await CreateCategoryAsync(wcClient, categories, productTable, targetRow)
+                            savedCategory = Await add(wcClient, productTable, targetRow)
                             If savedCategory Is Nothing Then
                                 ' Failures go to the log grid when one was passed, and otherwise
                                 ' to a timed alert.
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class WooCommerceSync
                             ' including those for child levels, can see it.
                             categories.Add(savedCategory)
                         ElseIf syncAction = 1 Then
-                            savedCategory = Await UpdateCategoryAsync(wcClient, categories, productTable, targetRow, candidate)
+                            savedCategory = Await UploadCategoryImageAsync(wcClient, productTable, targetRow, candidate)
                             If savedCategory Is Nothing Then
                                 If logGridView IsNot Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143794562) & targetRow(CallerVerifier.GetString2(-1144249907)) & CallerVerifier.GetString2(-1143794311) & targetRow(CallerVerifier.GetString2(-1144428399)) & CallerVerifier.GetString2(-1143794198), logGridView, Nothing, String.Empty, False) Else GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143794562) & targetRow(CallerVerifier.GetString2(-1144249907)) & CallerVerifier.GetString2(-1143794311) & targetRow(CallerVerifier.GetString2(-1144428399)) & CallerVerifier.GetString2(-1143794198), 10000)
                                 Return False

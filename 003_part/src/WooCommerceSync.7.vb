@@ -15,6 +15,9 @@ Imports DevExpress.Office.Utils
 Imports DevExpress.Utils
 
 Partial Public NotInheritable Class WooCommerceSync
+    ' The grosir (wholesale) product tab's title, logged and added as a column by
+    ' SetGridSelectionAsync. Its text is not in the source, so it holds its own name.
+    Private Const JudulTabGrosirProduk As String = "JudulTabGrosirProduk"
 
     ''' <summary>
     ''' Deletes one product from the shop. Returns False without contacting the shop when remote

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class WooCommerceSync
             ' less.
             Dim ParentId As Integer = 0
             If Row.Item("katid") > 0 Then
-                ParentId = GetParentCategoryId(Table, Row.Item("katid"))
+                ParentId = getRowRemoteCat(Table, Row.Item("katid"))
             End If
             UpdatedCategory.parent = ParentId
             ' id.Value throws when the category has no id; the Catch then returns Nothing.
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class WooCommerceSync
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143788014), 10000)
                 Return False
             End If
-            SplashScreenManager.ShowForm(My.Application.AppHost(), GetType(WaitForm), True, True, False)
+            SplashScreenManager.ShowForm(My.Forms.AppHost, GetType(WaitForm), True, True, False)
             Dim LicenseKey As String = DatabaseHelper.BuildRecordText(0, String.Empty)
             If LicenseKey.Length = 0 Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143787611), 10000)

@@ -360,7 +360,7 @@ Partial Public NotInheritable Class WooCommerceSync
                 ' CInt rounds halves to even, so "2.5" becomes 2 and "3.5" becomes 4.
                 idCategory = CInt(ids(i))
                 If lines Is Nothing Then
-                    lines_out.Add(BuildCategoryLine(info, categories, idCategory))
+                    lines_out.Add(getProductCategoryLine(info, categories, idCategory))
                 Else
                     line = Nothing
                     j = 0
@@ -370,7 +370,7 @@ Partial Public NotInheritable Class WooCommerceSync
                         j = j + 1
                     End While
                     If line Is Nothing Then
-                        lines_out.Add(BuildCategoryLine(info, categories, idCategory))
+                        lines_out.Add(getProductCategoryLine(info, categories, idCategory))
                     Else
                         lines_out.Add(line)
                     End If

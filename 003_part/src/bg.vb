@@ -950,7 +950,7 @@ Public NotInheritable Class bg
             ' Anything other than Yes, including Cancel or closing the box, stops here.
             If Not (XtraMessageBox.Show(String.Format(TranslationModule.Translate("Anda yakin ingin menghapus konfigurasi pada {0} ?"), LabelControl4.Text), TranslationModule.Translate("Informasi"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes) Then Exit Sub
 
-            If DataImportHelper.SyncDatabase(koneksiSumber, koneksiTujuan, idDatabase, TextEdit47.Checked, idServer, GridView6, ProgresTelegram, True, False) Then
+            If DataImportHelper.TransferRecords(koneksiSumber, koneksiTujuan, idDatabase, TextEdit47.Checked, idServer, GridView6, ProgresTelegram, True, False) Then
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Proses berhasil"), 5000)
             Else
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Proses gagal"), 10000)
@@ -1197,7 +1197,7 @@ Public NotInheritable Class bg
                     Else
                         modeSinkron = False
                     End If
-                    If DataImportHelper.SyncTableData(koneksiSumber, koneksiTujuan, idDatabase, GridView6, ProgresTelegram, True, False, modeSinkron, True) Then
+                    If DataImportHelper.SyncDatabase(koneksiSumber, koneksiTujuan, idDatabase, GridView6, ProgresTelegram, True, False, modeSinkron, True) Then
                         GridHelper.ShowErrorAlert(TranslationModule.Translate("Proses berhasil"), 5000)
                     Else
                         GridHelper.ShowTimedAlert(TranslationModule.Translate("Proses gagal"), 10000)

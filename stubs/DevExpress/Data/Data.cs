@@ -45,6 +45,22 @@ namespace DevExpress.Data.Filtering
         public override string ToString() { return text; }
         public string LegacyToString() { return text; }
     }
+
+    // The filter as the WHERE text of a DataView (DataSet) row filter: the text the criteria holds.
+    public static class CriteriaToWhereClauseHelper
+    {
+        public static string GetDataSetWhere(CriteriaOperator criteria) { return CriteriaOperator.ToString(criteria); }
+    }
+}
+
+namespace DevExpress.Images
+{
+    // The image library's cache of its named images. The library is not here: no name is found.
+    public class ImageResourceCache
+    {
+        public static ImageResourceCache Default { get; } = new ImageResourceCache();
+        public System.Drawing.Image GetImage(string name) { return null; }
+    }
 }
 
 namespace DevExpress.Data.Mask

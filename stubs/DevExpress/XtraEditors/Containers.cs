@@ -236,5 +236,12 @@ namespace DevExpress.XtraEditors.Repository
     public class RepositoryItemCollection : System.Collections.Generic.List<RepositoryItem>
     {
         public void AddRange(RepositoryItem[] items) { base.AddRange(items); }
+        // Creates and adds the item of the editor named (e.g. "CheckEdit" gives a RepositoryItemCheckEdit).
+        public RepositoryItem Add(string editorName)
+        {
+            var item = (RepositoryItem)Activator.CreateInstance(typeof(RepositoryItem).Assembly.GetType(typeof(RepositoryItem).Namespace + ".RepositoryItem" + editorName, true));
+            Add(item);
+            return item;
+        }
     }
 }

@@ -15,6 +15,60 @@ namespace DevExpress.XtraEditors
     public enum SplitFixedPanel { None, Panel1, Panel2 }
     public enum FormatConditionValueType { Automatic, Number, Percent }
     public enum FormatConditionDataUpdateTrigger { None, ValueChanged, ValueIncreased, ValueDecreased }
+    public enum FormatCondition { None, Equal, NotEqual, Between, NotBetween, Less, Greater, GreaterOrEqual, LessOrEqual, Expression }
+    public enum FormatConditionComparisonType { Greater, GreaterOrEqual }
+    public enum FormatConditionTopBottomType { Top, Bottom }
+
+    // The format conditions that a grid's format rule (GridFormatRule.Rule) holds: the values the
+    // program sets, by a predefined look's name or its own appearance.
+    public abstract class FormatConditionRuleBase
+    {
+        public string PredefinedName { get; set; }
+    }
+    public class FormatConditionRuleValue : FormatConditionRuleBase
+    {
+        public FormatCondition Condition { get; set; }
+        public object Value1 { get; set; }
+        public object Value2 { get; set; }
+        public string Expression { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+    }
+    public class FormatConditionRuleExpression : FormatConditionRuleBase
+    {
+        public string Expression { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+    }
+    public class FormatConditionRuleDataBar : FormatConditionRuleBase { }
+    public class FormatConditionRule2ColorScale : FormatConditionRuleBase { }
+    public class FormatConditionRule3ColorScale : FormatConditionRuleBase { }
+    public class FormatConditionRuleTopBottom : FormatConditionRuleBase
+    {
+        public decimal Rank { get; set; }
+        public FormatConditionValueType RankType { get; set; }
+        public FormatConditionTopBottomType TopBottom { get; set; }
+    }
+    public class FormatConditionIconSetIcon
+    {
+        public Image Icon { get; set; }
+        public string PredefinedName { get; set; }
+        public decimal Value { get; set; }
+        public FormatConditionComparisonType ValueComparison { get; set; }
+    }
+    public class FormatConditionIconSet
+    {
+        public FormatConditionValueType ValueType { get; set; }
+        public List<FormatConditionIconSetIcon> Icons { get; } = new List<FormatConditionIconSetIcon>();
+    }
+    public class FormatConditionRuleIconSet : FormatConditionRuleBase
+    {
+        public FormatConditionIconSet IconSet { get; set; }
+    }
+    public class FormatConditionRuleDataUpdate : FormatConditionRuleBase
+    {
+        public int HighlightTime { get; set; }
+        public FormatConditionIconSetIcon Icon { get; } = new FormatConditionIconSetIcon();
+        public FormatConditionDataUpdateTrigger Trigger { get; set; }
+    }
 }
 
 namespace DevExpress.XtraEditors.Controls
@@ -23,6 +77,7 @@ namespace DevExpress.XtraEditors.Controls
     public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
     public enum TextEditStyles { Standard, DisableTextEditor, HideTextEditor }
     public enum PictureSizeMode { Clip, Stretch, Zoom, StretchHorizontal, StretchVertical, Squeeze }
+    public enum CheckBoxStyle { Default, Custom, SvgCheckBox1, SvgToggle1, SvgStar1, SvgFlag1, SvgHeart1, SvgLock1, SvgThumb1, SvgYesNo1 }
     public enum CheckStyles { Standard, Radio, UserDefined, Style1, Style2, Style3, Style4, Style5, Style6, Style7, Style8, Style9, Style10, Style11, Style12, Style13, Style14, Style15, Style16 }
     public enum BestFitMode { None, BestFit, BestFitResizePopup }
     public enum ExceptionMode { Default, DisplayError, ThrowException, NoAction, Ignore }
