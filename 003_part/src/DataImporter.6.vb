@@ -34,7 +34,7 @@ Partial Friend Module DataImporter
     ''' Fetches one person's record and turns the XML into tables. Every failure alerts and returns
     ''' Nothing instead of throwing, because the outer Catch turns any exception into an alert.
     ''' </summary>
-    Private Async Function LoadDataSetAsync(
+    Friend Async Function LoadDataSetAsync(
         ssin As String, providerCode As String, insurerCode As String,
         ByVal exportXml As Boolean, ByVal notify As Boolean,
         urlBox As MemoEdit,
@@ -161,7 +161,7 @@ Partial Friend Module DataImporter
 
     End Function
 
-    Private Async Function ProcessRequestAsync(clientId As String, clientSecret As String, Optional verbose As Boolean = False, Optional confirm As Boolean = False) As Task(Of Boolean)
+    Friend Async Function ProcessRequestAsync(clientId As String, clientSecret As String, Optional verbose As Boolean = False, Optional confirm As Boolean = False) As Task(Of Boolean)
         Try
             ' The wait form is shown first. Finally closes it on every path, including the early
             ' credential returns.

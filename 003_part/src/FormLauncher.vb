@@ -94,6 +94,8 @@ Partial Module FormLauncher
     Public UserLabel As String = String.Empty
     Public ExitCode As Integer = 0
     Public IsFirstRun As Boolean = False
+    ' The group-send option that the export settings turn on.
+    Public IsRunningAsTool As Boolean = False
 
     Public Function SaveEntryLine(insertCommand As SqlCommand, ByVal lookupCommand As SqlCommand, settings As FormatSettings) As FlagHolder
         Dim result As New FlagHolder
