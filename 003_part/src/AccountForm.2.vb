@@ -46,7 +46,7 @@ Partial Public NotInheritable Class AccountForm
             ' poll timer. The Finally block below still translates the form.
             If DataAccess.TestConnectionString(_filePath, False) = False Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142857300)), 10000)
-                AppHost.AppHost.connectionForm.Show(Me)
+                AppHost.AppHost.GetConnectionForm().Show(Me)
                 Exit Sub
             Else
                 ' The same setting is read as a number just below, so an empty value has to be
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class AccountForm
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1141924271), String.Empty) = String.Empty Then
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142856981)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    AppHost.AppHost.connectionForm.Show(Me)
+                    AppHost.AppHost.GetConnectionForm().Show(Me)
                     Me.Close()
                 Else
                     ' Integer.Parse throws if the stored value is not a whole number. The Catch

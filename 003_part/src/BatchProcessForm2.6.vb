@@ -39,7 +39,7 @@ Partial Public NotInheritable Class BatchProcessForm2
             If hitInfo.InRow OrElse hitInfo.InRowCell Then
                 ' A hit with no column gets a fallback caption, so GetCaption is never called on
                 ' Nothing.
-                caption = If(hitInfo.Column Is Nothing, CallerVerifier.GetString2(-1144189122), hitInfo.Column.caption)
+                caption = If(hitInfo.Column Is Nothing, CallerVerifier.GetString2(-1144189122), hitInfo.Column.GetCaption())
                 Select Case caption
                     Case TranslationModule.Translate(CallerVerifier.GetString2(-1144211503))
                         OpenFocusedItem(Nothing, Nothing)

@@ -240,8 +240,8 @@ Partial Public NotInheritable Class DataBrowserForm
                 Return
             End If
             GetEleventhTextEdit().Text = record.GetReferenceCode()
-            Dim authCode As String = record.authCode
-            Dim statusCode As Integer = record.statusCode
+            Dim authCode As String = record.GetAuthCode()
+            Dim statusCode As Integer = record.GetStatusCode()
             ' Integer.TryParse always overwrites statusCode. On failure it leaves 0, so the value
             ' read on the line above never survives and a non-numeric auth code stores a status of
             ' 0.
@@ -249,7 +249,7 @@ Partial Public NotInheritable Class DataBrowserForm
             record.SetStatusCode(statusCode)
             ' A non-numeric auth code shows a fixed fallback text instead of the stored 0.
             If isParsed Then
-                GetTwelfthTextEdit().Text = record.statusCode.ToString()
+                GetTwelfthTextEdit().Text = record.GetStatusCode().ToString()
             Else
                 GetTwelfthTextEdit().Text = CallerVerifier.GetString2(-1144099316)
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144474784), 10000)

@@ -169,7 +169,7 @@ Partial Public NotInheritable Class DataBrowserForm
             ElseIf FimRecord.GetReferenceCode() <> String.Empty Then
                 XmlWriter.WriteStartElement(CallerVerifier.GetString2(-1144471467))
                 AppHelper.WriteOptionalXmlElement(XmlWriter, CallerVerifier.GetString2(-1144471517), FimRecord.GetReferenceCode(), String.Empty, String.Empty, False)
-                AppHelper.WriteOptionalXmlElement(XmlWriter, CallerVerifier.GetString2(-1144471501), FimRecord.authCode, String.Empty, String.Empty, False)
+                AppHelper.WriteOptionalXmlElement(XmlWriter, CallerVerifier.GetString2(-1144471501), FimRecord.GetAuthCode(), String.Empty, String.Empty, False)
                 AppHelper.WriteOptionalXmlElement(XmlWriter, CallerVerifier.GetString2(-1144471537), FimRecord.GetCreatedAt().ToString(CallerVerifier.GetString2(-1144098317)), String.Empty, String.Empty, False)
                 AppHelper.WriteOptionalXmlElement(XmlWriter, CallerVerifier.GetString2(-1144471524), FimRecord.GetCreatedAt().ToString(CallerVerifier.GetString2(-1144116035)), String.Empty, String.Empty, False)
                 XmlWriter.WriteEndElement()

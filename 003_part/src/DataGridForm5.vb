@@ -334,7 +334,7 @@ Public NotInheritable Class DataGridForm5
             DataGrid.BeginUpdate()
 
             ' Only the rows the user has selected are marked, not all shown rows.
-            Dim selectedRows As Integer() = GridView.selectedRows
+            Dim selectedRows As Integer() = GridView.GetSelectedRows()
 
             For Each RowHandle As Integer In selectedRows
                 GridView.SetRowCellValue(RowHandle, currCol, selected)

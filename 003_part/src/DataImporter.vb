@@ -637,12 +637,12 @@ Partial Module DataImporter
             ' ContentLength must be set before GetRequestStream is called.
             request.ContentLength = requestBytes.Length
 
-            requestStream = request.requestStream
+            requestStream = request.GetRequestStream()
             requestStream.Write(requestBytes, 0, requestBytes.Length)
             requestStream.Close()
 
             responseText = String.Empty
-            response = CType(request.response, HttpWebResponse)
+            response = CType(request.GetResponse(), HttpWebResponse)
             responseReader = New IO.StreamReader(response.GetResponseStream())
 
             Using responseReader

@@ -128,7 +128,7 @@ Public NotInheritable Class FileDownloader
             ' Connection failures are reported with the URL before any local file is touched.
             Try
                 request = CType(WebRequest.Create(url), HttpWebRequest)
-                response = CType(request.response, HttpWebResponse)
+                response = CType(request.GetResponse(), HttpWebResponse)
             Catch
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144136566) & url & CallerVerifier.GetString2(-1144136622),
                                 TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
@@ -258,7 +258,7 @@ Public NotInheritable Class FileDownloader
 
             Try
                 request = CType(WebRequest.Create(url), HttpWebRequest)
-                response = CType(request.response, HttpWebResponse)
+                response = CType(request.GetResponse(), HttpWebResponse)
             Catch ex As Exception
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144136566) & url & CallerVerifier.GetString2(-1144136622),
                                     TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
@@ -337,7 +337,7 @@ Public NotInheritable Class FileDownloader
         Try
             Try
                 request = CType(WebRequest.Create(url), HttpWebRequest)
-                response = CType(request.response, HttpWebResponse)
+                response = CType(request.GetResponse(), HttpWebResponse)
             Catch ex As Exception
                 ' The returned text includes the URL so the caller can tell which address failed.
                 Return CallerVerifier.GetString2(-1144136566) & url & CallerVerifier.GetString2(-1144136622)

@@ -233,7 +233,7 @@ Public Class GridBrowserForm4
     Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
         Try
             Dim scripts As New List(Of String)
-            Dim selectedRows As Integer() = GridView.selectedRows
+            Dim selectedRows As Integer() = GridView.GetSelectedRows()
             For Each rowHandle As Integer In selectedRows
                 scripts.Add(CStr(CallerVerifier.GetString2(-1142663192) & GridView.GetRowCellValue(rowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144253922)))
             Next

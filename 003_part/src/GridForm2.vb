@@ -409,7 +409,7 @@ Public NotInheritable Class GridForm2
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim checkColumn As GridColumn = Me.DataView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144258481))
             Me.DataGrid.BeginUpdate()
-            Dim selectedRows As Integer() = Me.DataView.selectedRows
+            Dim selectedRows As Integer() = Me.DataView.GetSelectedRows()
             For Each rowHandle As Integer In selectedRows
                 Me.DataView.SetRowCellValue(rowHandle, checkColumn, value)
             Next

@@ -437,7 +437,7 @@ Public Partial NotInheritable Class ItemGridForm5
 
             Dim colSelected2 As GridColumn = MainView.Columns(CallerVerifier.GetString2(-1144234618))
             DataGrid.BeginUpdate()
-            Dim selectedRows As Integer() = MainView.selectedRows
+            Dim selectedRows As Integer() = MainView.GetSelectedRows()
             For Each rowHandle3 As Integer In selectedRows
                 MainView.SetRowCellValue(rowHandle3, colSelected2, selectForAll3)
             Next

@@ -46,14 +46,14 @@ Partial Module PaymentGateway2
             ' ContentLength must be set before GetRequestStream and must equal the UTF-8 byte
             ' count, not the character count.
             request.ContentLength = requestBytes.Length
-            Dim requestStream As Stream = request.requestStream
+            Dim requestStream As Stream = request.GetRequestStream()
             requestStream.Write(requestBytes, 0, requestBytes.Length)
             requestStream.Close()
 
             Dim responseText As String = String.Empty
             ' A non-success status throws here and ends in the Catch fallback.
-            Dim response As HttpWebResponse = CType(request.Response, HttpWebResponse)
-            Using reader As New StreamReader(response.ResponseStream)
+            Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
+            Using reader As New StreamReader(response.GetResponseStream())
                 responseText = reader.ReadToEnd()
                 Dim result As TransactionModels.ProcessedTransactionsResult = JsonConvert.DeserializeObject(Of TransactionModels.ProcessedTransactionsResult)(responseText, JsonSettings)
                 ' If the body deserializes to Nothing, this line throws and the Catch returns the

@@ -487,12 +487,12 @@ Partial Module PaymentGateway2
                 ' request body is sent.
                 Dim Cache As CacheEntry = ResolveProviderId(Result2.ProvidersData.ProviderId)
                 If Not Cache.GetFlag() Then
-                    If LogMemo IsNot Nothing Then LogMemo.Text = Cache.Label
-                    If ResponseMemo IsNot Nothing Then ResponseMemo.Text = Cache.Label
+                    If LogMemo IsNot Nothing Then LogMemo.Text = Cache.GetLabel()
+                    If ResponseMemo IsNot Nothing Then ResponseMemo.Text = Cache.GetLabel()
                     UseProxy = False
                     Exit Try
                 End If
-                Connection.aadeProviderId = Cache.Label
+                Connection.aadeProviderId = Cache.GetLabel()
                 Connection.aadeProviderSignatureData = Result2.ProvidersData.Uid
                 Connection.aadeProviderSignature = Result2.ProvidersData.Signature
                 If Offset > 0 Then
@@ -510,7 +510,7 @@ Partial Module PaymentGateway2
                 ' ContentLength must be the UTF-8 byte count, not the character count, and it must
                 ' be set before GetRequestStream. For example, "é" is one character but two bytes.
                 WebRequest.ContentLength = Buffer.Length
-                Dim ResponseStream As Stream = WebRequest.requestStream
+                Dim ResponseStream As Stream = WebRequest.GetRequestStream()
                 ResponseStream.Write(Buffer, 0, Buffer.Length)
                 ResponseStream.Close()
 
@@ -524,8 +524,8 @@ Partial Module PaymentGateway2
                     ' HttpWebRequest.GetResponse throws a WebException for error statuses. The
                     ' error body then goes to Boundary in the catch below, and UseProxy stays
                     ' False.
-                    Dim WebResponse As HttpWebResponse = CType(WebRequest.Response, HttpWebResponse)
-                    Using ResponseReader As New StreamReader(WebResponse.ResponseStream)
+                    Dim WebResponse As HttpWebResponse = CType(WebRequest.GetResponse(), HttpWebResponse)
+                    Using ResponseReader As New StreamReader(WebResponse.GetResponseStream())
                         Boundary = ResponseReader.ReadToEnd()
                         ' Polling starts only when the first reply body is empty. A non-empty body
                         ' is only shown in ResponseMemo and leaves UseProxy False, so an immediate
@@ -629,7 +629,7 @@ Partial Module PaymentGateway2
                         ' timeout or connection failure. Reading it then throws, and the exception
                         ' message is shown instead.
                         Dim FailedResponse As HttpWebResponse = CType(WebFailure.Response, HttpWebResponse)
-                        Dim FailedStream As Stream = FailedResponse.ResponseStream
+                        Dim FailedStream As Stream = FailedResponse.GetResponseStream()
                         Dim FailedReader As New StreamReader(FailedStream)
                         Boundary = FailedReader.ReadToEnd()
                     Catch ReadError As Exception

@@ -847,7 +847,7 @@ Public NotInheritable Class PosTestForm
             request.Timeout = 100000
             ' GetResponse throws WebException for non-success statuses, so an error status lands
             ' in the Catch.
-            Dim ss As System.Net.HttpWebResponse = DirectCast(request.response, HttpWebResponse)
+            Dim ss As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
             Dim sr = New System.IO.StreamReader(ss.GetResponseStream())
             ' Disposing the reader also closes the response stream it wraps.
             Using (sr)

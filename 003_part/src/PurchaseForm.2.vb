@@ -86,7 +86,7 @@ Partial Public NotInheritable Class PurchaseForm
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143091294) & backupCount.ToString() & CallerVerifier.GetString2(-1143091399), ItemsGridView, Nothing, String.Empty, False)
             End If
             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143091426), ItemsGridView, Nothing, String.Empty, False)
-            nextNumber = CInt(DatabaseHelper.nextNumber)
+            nextNumber = CInt(DatabaseHelper.GetNextNumber())
             _exportItems.Clear()
             count = 0
             groupIds = New List(Of Integer)

@@ -208,7 +208,7 @@ Partial Public NotInheritable Class PurchaseForm
                 ' CInt throws if the value is not numeric or does not fit in Int32, and the Catch
                 ' turns that into an alert with nothing run. CInt also rounds half to even, so 2.5
                 ' becomes 2.
-                Dim Profiling As Integer = CInt(DatabaseHelper.nextNumber)
+                Dim Profiling As Integer = CInt(DatabaseHelper.GetNextNumber())
 
                 DetailTabs.SelectedTabPage = DetailPageGeneral
                 _exportItems.Add(CallerVerifier.GetString2(-1143090242) & DatabaseHelper.LineSeparator & CallerVerifier.GetString2(-1143101454))

@@ -468,7 +468,7 @@ Public NotInheritable Class QueryForm
                 Exit Sub
             End If
             DataImporter.LoadConfiguration()
-            Dim selectedRows As Integer() = DataView.selectedRows
+            Dim selectedRows As Integer() = DataView.GetSelectedRows()
             For Each rowHandle As Integer In selectedRows
                 ' Negative handles are group rows and carry no order data.
                 If rowHandle < 0 Then

@@ -279,7 +279,7 @@ Public NotInheritable Class RecordEditorForm6
 			Dim objResponse As HttpWebResponse
 
 			Try
-				objResponse = CType(wrGETURL.response, HttpWebResponse)
+				objResponse = CType(wrGETURL.GetResponse(), HttpWebResponse)
 			Catch ex As WebException
 				objResponse = CType(ex.Response, HttpWebResponse)
 			End Try
@@ -287,7 +287,7 @@ Public NotInheritable Class RecordEditorForm6
 			DataAccess.ControlTypeName = objResponse.StatusCode
 
 			If objResponse.StatusCode = HttpStatusCode.OK Then
-				Dim responseStream As Stream = objResponse.responseStream
+				Dim responseStream As Stream = objResponse.GetResponseStream()
 				Dim objStreamReader As StreamReader = New StreamReader(responseStream, System.Text.Encoding.UTF8)
 				Dim strHTML As String = objStreamReader.ReadToEnd()
 

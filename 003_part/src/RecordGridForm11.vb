@@ -387,7 +387,7 @@ Partial Public NotInheritable Class RecordGridForm11
 
             Me.GridControl2.BeginUpdate()
             ' In CellSelect mode, this returns the rows that have at least one selected cell.
-            Dim selectedRows As Integer() = Me.GridView2.selectedRows
+            Dim selectedRows As Integer() = Me.GridView2.GetSelectedRows()
 
             For Each rowHandle As Integer In selectedRows
                 Me.GridView2.SetRowCellValue(rowHandle, mColumnSeleccion, value)

@@ -362,7 +362,7 @@ Public NotInheritable Class RecordsForm9
         Try
             Dim dr As DataRow
             Dim deleteScripts As New List(Of String)
-            Dim selectedRows As Integer() = RecordView.selectedRows
+            Dim selectedRows As Integer() = RecordView.GetSelectedRows()
             Dim message As String = String.Empty
             Dim proceed As Boolean
             For Each rowHandle As Integer In selectedRows

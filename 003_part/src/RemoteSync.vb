@@ -582,7 +582,7 @@ Public NotInheritable Class RemoteSync
             table = DataAccess2.FillDataTable(sql, CallerVerifier.GetString2(-1144031639))
             Dim statement As String
             ' The starting value handed to BuildPaddedStatements, used for this section only.
-            Dim nextNumber As Integer = DatabaseHelper.nextNumber
+            Dim nextNumber As Integer = DatabaseHelper.GetNextNumber()
             insertPrefix = CallerVerifier.GetString2(-1143090393) & DatabaseHelper.LineSeparator & CallerVerifier.GetString2(-1143101193)
             If Not DatabaseHelper.BuildPaddedStatements(table, insertPrefix, statements, Nothing, 0, False, nextNumber, CallerVerifier.GetString2(-1143206711), CallerVerifier.GetString2(-1144249874)) Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143101364), 10000)

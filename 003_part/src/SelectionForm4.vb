@@ -644,7 +644,7 @@ CallerVerifier.GetString2(-1143174710)
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim solbetorSecim As GridColumn = MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144258481))
             MainGrid.BeginUpdate()
-            Dim selectedRows As Integer() = MainView.selectedRows
+            Dim selectedRows As Integer() = MainView.GetSelectedRows()
             For Each rowHandle As Integer In selectedRows
                 MainView.SetRowCellValue(rowHandle, solbetorSecim, blm)
             Next

@@ -422,7 +422,7 @@ Public NotInheritable Class SelectionGridForm2
             Dim Col As GridColumn = MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144258481))
             DataGrid.BeginUpdate()
             ' Selected row handles come from the view, so they follow the current sort and filter.
-            Dim indexes As Integer() = MainGridView.selectedRows
+            Dim indexes As Integer() = MainGridView.GetSelectedRows()
             For Each index As Integer In indexes
                 MainGridView.SetRowCellValue(index, Col, Bool)
             Next index
@@ -721,7 +721,7 @@ Public NotInheritable Class SelectionGridForm2
     ''' </summary>
     Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
         Try
-            Dim selectedRows As Integer() = MainGridView.selectedRows
+            Dim selectedRows As Integer() = MainGridView.GetSelectedRows()
             ' Only Yes continues. No is the default button, so Enter declines, and Cancel also
             ' returns.
             If Not (XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143139562)), selectedRows.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1143139223)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes) Then Return

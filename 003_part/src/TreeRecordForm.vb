@@ -267,7 +267,7 @@ Public NotInheritable Class TreeRecordForm
                 Dim VFocusedNodeTmp As DevExpress.XtraTreeList.Nodes.TreeListNode = CategoryTree.FocusedNode
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 Dim Gridlist As New List(Of String)
-                Dim selectedRows As Integer() = RecordsView.selectedRows
+                Dim selectedRows As Integer() = RecordsView.GetSelectedRows()
                 If selectedRows.Length = 0 Then
                     DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show("برجاء تحديد صف واحد على الأقل", "تنبيه", MessageBoxButtons.OK, MessageBoxIcon.Error)
