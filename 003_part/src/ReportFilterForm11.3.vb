@@ -16,26 +16,26 @@ Partial Public NotInheritable Class ReportFilterForm11
             ' Each related button stays enabled only while its stored value gives a nonzero
             ' number.
             If AppHelper.ParseIntOrZero(_fiscalPeriod.EpagelmaOdigos) = 0 Then
-                CType(GetSaveButton(), BarItem).Enabled = False
+                CType(SaveButton, BarItem).Enabled = False
             End If
             If AppHelper.ParseIntOrZero(_fiscalPeriod.EpagelmaPelatis) = 0 Then
-                CType(GetPrintButton(), BarItem).Enabled = False
+                CType(PrintButton, BarItem).Enabled = False
             End If
 
             If AppHelper.ParseIntOrZero(_fiscalPeriod.EpagelmaPromiteftis) = 0 Then
-                CType(GetClearButton(), BarItem).Enabled = False
+                CType(ClearButton, BarItem).Enabled = False
             End If
 
             SetItemCaption(GetReport1Button(), _fiscalPeriod.Rep1Synalasomenoi)
-            SetItemCaption(GetShowButton(), _fiscalPeriod.Rep2SynalasomenoiKK1)
-            SetItemCaption(GetCancelButton(), _fiscalPeriod.Rep3KK2)
+            SetItemCaption(showButton, _fiscalPeriod.Rep2SynalasomenoiKK1)
+            SetItemCaption(cancelButton, _fiscalPeriod.Rep3KK2)
             SetItemCaption(GetReport4Button(), _fiscalPeriod.Rep4SynoloExodaByMonth)
             SetItemCaption(GetReport5Button(), _fiscalPeriod.Rep5SynoloEsodaByMonth)
-            SetItemCaption(GetRedoButton(), _fiscalPeriod.Rep6ExodaByMonthDetails)
-            SetItemCaption(GetFirstButton(), _fiscalPeriod.Rep7EsodaByMonthDetails)
-            SetItemCaption(GetLastButton(), _fiscalPeriod.Rep8KK1ByMonth)
-            SetItemCaption(GetDeleteButton(), _fiscalPeriod.Rep9Posotites)
-            SetItemCaption(GetSearchButton(), _fiscalPeriod.Rep10Kerdoforia)
+            SetItemCaption(redoButton, _fiscalPeriod.Rep6ExodaByMonthDetails)
+            SetItemCaption(firstButton, _fiscalPeriod.Rep7EsodaByMonthDetails)
+            SetItemCaption(lastButton, _fiscalPeriod.Rep8KK1ByMonth)
+            SetItemCaption(deleteButton, _fiscalPeriod.Rep9Posotites)
+            SetItemCaption(searchButton, _fiscalPeriod.Rep10Kerdoforia)
 
             ValidateFromDate()
             ValidateToDate()
@@ -235,11 +235,11 @@ Partial Public NotInheritable Class ReportFilterForm11
     End Sub
     Private Sub OnExportGridClick(sender As Object, e As ItemClickEventArgs)
         Try
-            Dim view As GridView = TryCast(GetResultGrid().MainView, GridView)
+            Dim view As GridView = TryCast(ResultGrid.MainView, GridView)
             ' A main view that is not a GridView is skipped without a message, and export errors
             ' are swallowed.
             If view Is Nothing Then Return
-            GridHelper.ExportGridView(GetResultGrid(), view, CStr(GetTitleEdit().EditValue), False, True)
+            GridHelper.ExportGridView(ResultGrid, view, CStr(GetTitleEdit().EditValue), False, True)
         Catch
         End Try
     End Sub
@@ -301,7 +301,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             Else
                 _selectedCount = CShort(GetFourthFilterCombo().EditValue.ToString().Split(","c).Length)
             End If
-            GetTotalLabel().Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  {0}", _selectedCount.ToString)
+            totalLabel.Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  {0}", _selectedCount.ToString)
         Catch
             'do nothing
         End Try
@@ -418,14 +418,14 @@ Partial Public NotInheritable Class ReportFilterForm11
             Dim table As DataTable = BuildReportTable()
             ' The old data and columns are cleared before the empty check. An empty or missing
             ' result therefore leaves an empty grid, not the previous one.
-            GetResultGrid().DataSource = Nothing
+            ResultGrid.DataSource = Nothing
             GetResultView().Columns.Clear()
 
             If table Is Nothing OrElse table.Rows.Count = 0 Then
                 GridHelper.ShowTimedAlert("Δeν εvp1σKO5 8ζEVψΦóYQ5SEIS lank1Ú", 10000)
                 Return
             End If
-            GetResultGrid().DataSource = table
+            ResultGrid.DataSource = table
             ' The result table must contain these named columns. A missing one yields Nothing,
             ' throws, and leaves the grid half configured.
             GetResultView().Columns("AAF").Visible = False
@@ -434,7 +434,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             GetResultView().Columns("Κωδ_Οσωνεπώνυμο").Fixed = FixedStyle.Left
             GetResultView().Columns("Κωδ_Οσωνεπώνυμο").AppearanceCell.BackColor = Color.LightPink
             _columnEditor = GridHelper.CreatePrecisionTextEdit(2, 2)
-            GetResultGrid().RepositoryItems.Add(_columnEditor)
+            ResultGrid.RepositoryItems.Add(_columnEditor)
             ' Rules are cleared on every load so that reloading does not stack another set of data
             ' bars and colour scales.
             GetResultView().FormatRules.Clear()
