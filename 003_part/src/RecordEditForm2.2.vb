@@ -102,4 +102,72 @@ Partial Public NotInheritable Class RecordEditForm2
         ' Runs even when components is Nothing, so the base form's own cleanup always happens.
         MyBase.Dispose(disposing)
     End Sub
+
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, the
+    ' bar items on the first bar, and the other controls in one scrolling panel.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.primaryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.secondaryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.entryText1 = New DevExpress.XtraEditors.TextEdit()
+        Me.quaternaryLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.tertiaryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.quinaryLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.quaternaryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.notesMemo = New DevExpress.XtraEditors.MemoExEdit()
+        Me.dateField = New DevExpress.XtraEditors.DateEdit()
+        Me.entryText2 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText3 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText4 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText5 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText6 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText7 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText8 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText9 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText10 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText11 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText12 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText13 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText14 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText15 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText16 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText17 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText18 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText19 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText20 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText21 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText22 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText23 = New DevExpress.XtraEditors.TextEdit()
+        Me.entryText24 = New DevExpress.XtraEditors.TextEdit()
+        Me._barManager = New DevExpress.XtraBars.BarManager(Me.components)
+        Me._dock1 = New DevExpress.XtraBars.BarDockControl()
+        Me._dock2 = New DevExpress.XtraBars.BarDockControl()
+        Me._dock3 = New DevExpress.XtraBars.BarDockControl()
+        Me._dock4 = New DevExpress.XtraBars.BarDockControl()
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.primaryLookUp, Me.secondaryLookUp, Me.entryText1, Me.quaternaryLabel, Me.tertiaryLookUp, Me.quinaryLabel,
+            Me.quaternaryLookUp, Me.notesMemo, Me.dateField, Me.entryText2, Me.entryText3, Me.entryText4,
+            Me.entryText5, Me.entryText6, Me.entryText7, Me.entryText8, Me.entryText9, Me.entryText10,
+            Me.entryText11, Me.entryText12, Me.entryText13, Me.entryText14, Me.entryText15, Me.entryText16,
+            Me.entryText17, Me.entryText18, Me.entryText19, Me.entryText20, Me.entryText21, Me.entryText22,
+            Me.entryText23, Me.entryText24})
+        Me.Controls.Add(layout)
+        Me._dock1.Dock = System.Windows.Forms.DockStyle.Top
+        Me._barManager.DockControls.Add(Me._dock1)
+        Me.Controls.Add(Me._dock1)
+        Me._dock2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me._barManager.DockControls.Add(Me._dock2)
+        Me.Controls.Add(Me._dock2)
+        Me._dock3.Dock = System.Windows.Forms.DockStyle.Left
+        Me._barManager.DockControls.Add(Me._dock3)
+        Me.Controls.Add(Me._dock3)
+        Me._dock4.Dock = System.Windows.Forms.DockStyle.Right
+        Me._barManager.DockControls.Add(Me._dock4)
+        Me.Controls.Add(Me._dock4)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me._barManager.Form = Me
+    End Sub
 End Class

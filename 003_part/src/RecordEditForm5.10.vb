@@ -5,16 +5,16 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Sub LoadFormFromJson()
         Try
-            Dim fggObject = JsonConvert.DeserializeObject(Of InvoiceModels.DeliveryNote2)(GetNotesMemo().Text)
+            Dim fggObject = JsonConvert.DeserializeObject(Of InvoiceModels.DeliveryNote2)(NotesMemo.Text)
             If fggObject IsNot Nothing Then
                 ' If dispatchDate holds no value, .Value throws, the remaining controls are not
                 ' loaded and the alert is shown.
-                GetStartDateEdit().DateTime = fggObject.dispatchDate.Value
-                GetStartTimeEdit().EditValue = fggObject.dispatchTime
-                GetFilterTextEdit().EditValue = fggObject.otherMovePurposeTitle
+                StartDateEdit.DateTime = fggObject.dispatchDate.Value
+                StartTimeEdit.EditValue = fggObject.dispatchTime
+                FilterTextEdit.EditValue = fggObject.otherMovePurposeTitle
                 GetThemeLookUp().EditValue = fggObject.reverseDeliveryNotePurpose
                 GetLanguageLookUp().EditValue = fggObject.receivingNotePurpose
-                GetSearchTextEdit().EditValue = fggObject.otherReceivingNotePurposeTitle
+                SearchTextEdit.EditValue = fggObject.otherReceivingNotePurposeTitle
                 GetLoggingCheck().Checked = fggObject.nonObligatedRecipient
                 GetTrackingCheck().Checked = fggObject.withoutDigitalTransportTracking
 
@@ -29,18 +29,18 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub SaveFormToJson()
         Try
             Dim fggObject As InvoiceModels.DeliveryNote2 = New InvoiceModels.DeliveryNote2
-            fggObject.dispatchDate = GetStartDateEdit().DateTime
+            fggObject.dispatchDate = StartDateEdit.DateTime
             ' An empty time editor makes CDate throw, so nothing is saved and the memo keeps its
             ' earlier JSON.
-            fggObject.dispatchTime = CDate(GetStartTimeEdit().EditValue)
-            fggObject.otherMovePurposeTitle = GetFilterTextEdit().Text
+            fggObject.dispatchTime = CDate(StartTimeEdit.EditValue)
+            fggObject.otherMovePurposeTitle = FilterTextEdit.Text
             ' When a lookup does not validate, its purpose keeps the default of the new object.
             If GridHelper.ValidateLookUpEdit(GetThemeLookUp(), String.Empty, False, False) Then fggObject.reverseDeliveryNotePurpose = CInt(GetThemeLookUp().EditValue)
             If GridHelper.ValidateLookUpEdit(GetLanguageLookUp(), String.Empty, False, False) Then fggObject.receivingNotePurpose = CInt(GetLanguageLookUp().EditValue)
-            fggObject.otherReceivingNotePurposeTitle = GetSearchTextEdit().Text
+            fggObject.otherReceivingNotePurposeTitle = SearchTextEdit.Text
             fggObject.nonObligatedRecipient = GetLoggingCheck().Checked
             fggObject.withoutDigitalTransportTracking = GetTrackingCheck().Checked
-            GetNotesMemo().Text = JsonConvert.SerializeObject(fggObject)
+            NotesMemo.Text = JsonConvert.SerializeObject(fggObject)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(TranslationModule.Translate("ERR00012211") + ex.Message.ToString, 10000)
 

@@ -137,4 +137,168 @@ Partial Public NotInheritable Class RecordEditForm5
         MyBase.Dispose(disposing)
     End Sub
 
+
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, the
+    ' bar items on the first bar, and the other controls in one scrolling panel.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.Components = New System.ComponentModel.Container()
+        Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.MainGrid = New DevExpress.XtraGrid.GridControl()
+        Me.GridContextMenu = New ContextMenuStrip(Me.Components)
+        Me.StatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TitleLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me.NameTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SaveItemButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.AmountTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.QuantityTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.StartTimeEdit = New DevExpress.XtraEditors.TimeEdit()
+        Me.BrowseButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SearchTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.RemarkTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.EmailTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.MenuItem01 = New ToolStripMenuItem()
+        Me.LookupEditor01 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TextEditor01 = New DevExpress.XtraEditors.TextEdit()
+        Me.ActionButton01 = New DevExpress.XtraEditors.SimpleButton()
+        Me.ToolbarButton07 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ToolbarButton09 = New DevExpress.XtraBars.BarButtonItem()
+        Me.CheckEditor01 = New DevExpress.XtraEditors.CheckEdit()
+        Me.CheckEditor02 = New DevExpress.XtraEditors.CheckEdit()
+        Me.TextEditor04 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEditor05 = New DevExpress.XtraEditors.TextEdit()
+        Me.MemoEditor01 = New DevExpress.XtraEditors.MemoEdit()
+        Me.ActionButton02 = New DevExpress.XtraEditors.SimpleButton()
+        Me.ActionButton032 = New DevExpress.XtraEditors.SimpleButton()
+        Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.CategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RegionLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.NoteTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.MainTabControl = New DevExpress.XtraTab.XtraTabControl()
+        Me.HistoryTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.AmountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TaxTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DiscountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.QuantityTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.UnitPriceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CodeTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.RemarksTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReferenceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SkuTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.BarcodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ColorTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.WeightTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.HeightTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DepthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.LengthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ContactTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.EmailTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.CommentMemoEdit = New DevExpress.XtraEditors.MemoExEdit()
+        Me.DueDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.WidthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReferenceLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ShippingLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.NoticeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.BillingLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SearchTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FilterTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CustomerTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.HelpLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetTextBox1 = New DevExpress.XtraEditors.TextEdit()
+        Me.InfoLabel01 = New DevExpress.XtraEditors.LabelControl()
+        Me.DatePicker01 = New DevExpress.XtraEditors.DateEdit()
+        Me.EditItem01 = New DevExpress.XtraBars.BarEditItem()
+        Me.ProgressBar01 = New DevExpress.XtraEditors.Repository.RepositoryItemProgressBar()
+        Me.LookUpSelector01 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.InfoLabel02 = New DevExpress.XtraEditors.LabelControl()
+        Me.CheckBox01 = New DevExpress.XtraEditors.CheckEdit()
+        Me.RefreshTimer01 = New System.Windows.Forms.Timer(Me.Components)
+        Me.SearchSelector01 = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.FirstCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.FirstTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.ThirdCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.MainCalcEdit = New DevExpress.XtraEditors.CalcEdit()
+        Me.MainTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.SecondLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.BarManager = New DevExpress.XtraBars.BarManager(Me.Components)
+        Me.MainBar = New DevExpress.XtraBars.Bar()
+        Me.FirstBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.SecondBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.ThirdBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.FourthBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.SecondBar = New DevExpress.XtraBars.Bar()
+        Me.FifthBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.TopDock = New DevExpress.XtraBars.BarDockControl()
+        Me.LeftDock = New DevExpress.XtraBars.BarDockControl()
+        Me.RightDock = New DevExpress.XtraBars.BarDockControl()
+        Me.BottomDock = New DevExpress.XtraBars.BarDockControl()
+        Me.SecondStatusItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.ThirdStatusItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.SeventhBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.EighthBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.ConfirmButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.CodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.NameTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.CategoryLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.PriceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.QuantityTextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.UnitTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SupplierTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.NotesLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.NinthBarButton2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.NotesGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.DateTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.LocationTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OwnerTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ContactTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.EmailTextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.PhoneTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ProductSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.BarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveItemButton, Me.ToolbarButton07, Me.ToolbarButton09, Me.EditItem01, Me.FirstBarButton, Me.SecondBarButton,
+            Me.ThirdBarButton, Me.FourthBarButton, Me.FifthBarButton, Me.SecondStatusItem, Me.ThirdStatusItem, Me.SeventhBarButton,
+            Me.EighthBarButton, Me.NinthBarButton2})
+        Me.MainBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveItemButton, Me.ToolbarButton07, Me.ToolbarButton09, Me.EditItem01, Me.FirstBarButton, Me.SecondBarButton,
+            Me.ThirdBarButton, Me.FourthBarButton, Me.FifthBarButton, Me.SecondStatusItem, Me.ThirdStatusItem, Me.SeventhBarButton,
+            Me.EighthBarButton, Me.NinthBarButton2})
+        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem01})
+        Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.HistoryTabPage, Me.MainTabPage})
+        Me.BarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.MainBar, Me.SecondBar})
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.StartDateEdit, Me.MainGrid, Me.StatusLookUp, Me.TitleLabel2, Me.NameTextEdit, Me.AmountTextEdit2,
+            Me.QuantityTextEdit, Me.StartTimeEdit, Me.BrowseButton, Me.StatusLabel, Me.SearchTextEdit2, Me.RemarkTextEdit,
+            Me.EmailTextEdit, Me.LookupEditor01, Me.TextEditor01, Me.ActionButton01, Me.CheckEditor01, Me.CheckEditor02,
+            Me.TextEditor04, Me.TextEditor05, Me.MemoEditor01, Me.ActionButton02, Me.ActionButton032, Me.NotesMemo,
+            Me.CategoryLookUp, Me.RegionLookUp2, Me.NoteTextEdit, Me.MainTabControl, Me.AmountTextEdit, Me.TaxTextEdit,
+            Me.DiscountTextEdit, Me.QuantityTextEdit2, Me.UnitPriceTextEdit, Me.CodeTextEdit2, Me.RemarksTextEdit, Me.ReferenceTextEdit,
+            Me.SkuTextEdit, Me.BarcodeTextEdit, Me.ColorTextEdit, Me.WeightTextEdit, Me.HeightTextEdit, Me.DepthTextEdit,
+            Me.LengthTextEdit, Me.ContactTextEdit, Me.EmailTextEdit2, Me.CommentMemoEdit, Me.DueDateEdit, Me.WidthTextEdit,
+            Me.ReferenceLabel, Me.ShippingLookUp, Me.NoticeLabel, Me.BillingLookUp, Me.SearchTextEdit, Me.FilterTextEdit,
+            Me.CustomerTextEdit, Me.HelpLabel, Me.GetTextBox1, Me.InfoLabel01, Me.DatePicker01, Me.LookUpSelector01,
+            Me.InfoLabel02, Me.CheckBox01, Me.SearchSelector01, Me.FirstCheckEdit, Me.FirstTextEdit, Me.SecondTextEdit,
+            Me.SecondCheckEdit, Me.ThirdCheckEdit, Me.MainCalcEdit, Me.SecondLookUpEdit, Me.ConfirmButton, Me.CodeTextEdit,
+            Me.NameTextEdit2, Me.CategoryLookUp2, Me.PriceTextEdit, Me.QuantityTextEdit3, Me.UnitTextEdit, Me.SupplierTextEdit,
+            Me.NotesLabel, Me.NotesGroup, Me.DateTextEdit, Me.LocationTextEdit, Me.OwnerTextEdit, Me.ContactTextEdit2,
+            Me.EmailTextEdit3, Me.PhoneTextEdit, Me.RegionLookUp, Me.ProductSearchLookUp})
+        Me.Controls.Add(layout)
+        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BarManager.DockControls.Add(Me.TopDock)
+        Me.Controls.Add(Me.TopDock)
+        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me.BarManager.DockControls.Add(Me.LeftDock)
+        Me.Controls.Add(Me.LeftDock)
+        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BarManager.DockControls.Add(Me.RightDock)
+        Me.Controls.Add(Me.RightDock)
+        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BarManager.DockControls.Add(Me.BottomDock)
+        Me.Controls.Add(Me.BottomDock)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.BarManager.Form = Me
+    End Sub
 End Class

@@ -55,8 +55,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 State01 = PaymentGateway2.LoadStoredResponse()
             End If
 
-            GetCategoryLookUp().Tag = CallerVerifier.GetString2(-1142764077) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144463751), String.Empty, False) & CallerVerifier.GetString2(-1142764194)
-            GridHelper.BindLookUpFromFile(GetCategoryLookUp(), GetCategoryLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144031413), String.Empty, False, 12)
+            CategoryLookUp.Tag = CallerVerifier.GetString2(-1142764077) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144463751), String.Empty, False) & CallerVerifier.GetString2(-1142764194)
+            GridHelper.BindLookUpFromFile(CategoryLookUp, CategoryLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144031413), String.Empty, False, 12)
 
             RenderSummaryTags()
         Catch ex As Exception

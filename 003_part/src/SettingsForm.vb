@@ -162,4 +162,79 @@ Partial Public NotInheritable Class SettingsForm
         ' components go before the form that holds them.
         MyBase.Dispose(disposing)
     End Sub
+
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, the
+    ' bar items on the first bar, and the other controls in one scrolling panel.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.MainBarManager = New DevExpress.XtraBars.BarManager(Me._components)
+        Me.TopDock = New DevExpress.XtraBars.BarDockControl()
+        Me.BottomDock = New DevExpress.XtraBars.BarDockControl()
+        Me.LeftDock = New DevExpress.XtraBars.BarDockControl()
+        Me.RightDock = New DevExpress.XtraBars.BarDockControl()
+        Me.MainTabControl = New DevExpress.XtraTab.XtraTabControl()
+        Me.FirstTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.SecondTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.NameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DescriptionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.NotesEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.StatusEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ContactEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PhoneEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AddressEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CityEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PostalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CountryEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RegionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.YearEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.QuantityEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PriceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.NoteEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.EndEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.UserNameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ServerNameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.EnableLoggingCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.EnableCacheCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.AutoStartCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.TimeoutSpin = New DevExpress.XtraEditors.SpinEdit()
+        Me.RetrySpin = New DevExpress.XtraEditors.SpinEdit()
+        Me.ProxyCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.PasswordEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DatabaseEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.UseSslCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.KeepAliveCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.ShowTipsCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEnabled = New DevExpress.XtraEditors.CheckEdit()
+        Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.FirstTabPage, Me.SecondTabPage})
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.MainTabControl, Me.NameEdit, Me.CodeEdit, Me.DescriptionEdit, Me.AmountEdit, Me.NotesEdit,
+            Me.StatusEdit, Me.ReferenceEdit, Me.CategoryLookUp, Me.ContactEdit, Me.PhoneEdit, Me.AddressEdit,
+            Me.CityEdit, Me.PostalEdit, Me.CountryEdit, Me.RegionEdit, Me.YearEdit, Me.QuantityEdit,
+            Me.PriceEdit, Me.NoteEdit, Me.EndEdit, Me.UserNameEdit, Me.ThemeLookUp, Me.ServerNameEdit,
+            Me.EnableLoggingCheck, Me.EnableCacheCheck, Me.AutoStartCheck, Me.TimeoutSpin, Me.RetrySpin, Me.ProxyCheck,
+            Me.PasswordEdit, Me.DatabaseEdit, Me.UseSslCheck, Me.KeepAliveCheck, Me.ShowTipsCheck, Me._checkEnabled})
+        Me.Controls.Add(layout)
+        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me.MainBarManager.DockControls.Add(Me.TopDock)
+        Me.Controls.Add(Me.TopDock)
+        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MainBarManager.DockControls.Add(Me.BottomDock)
+        Me.Controls.Add(Me.BottomDock)
+        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me.MainBarManager.DockControls.Add(Me.LeftDock)
+        Me.Controls.Add(Me.LeftDock)
+        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me.MainBarManager.DockControls.Add(Me.RightDock)
+        Me.Controls.Add(Me.RightDock)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.MainBarManager.Form = Me
+    End Sub
 End Class
