@@ -36,175 +36,175 @@ Partial Public NotInheritable Class OptionsForm4
             Try
                 ' Integer.Parse takes only whole numbers. For example "12" gives 12, but "12.5" or
                 ' "" throw and are ignored.
-                GetTextEdit6().EditValue = Integer.Parse(root.Element("p1").Value)
+                TextEdit6.EditValue = Integer.Parse(root.Element("p1").Value)
             Catch
             End Try
             Try
-                GetTextEdit5().EditValue = Integer.Parse(root.Element("p5").Value)
+                TextEdit5.EditValue = Integer.Parse(root.Element("p5").Value)
             Catch
             End Try
             Try
-                GetTextEdit2().EditValue = Integer.Parse(root.Element("p2").Value)
+                TextEdit2.EditValue = Integer.Parse(root.Element("p2").Value)
             Catch
             End Try
             Try
-                GetTextEdit().EditValue = Integer.Parse(root.Element("p12").Value)
+                TextEdit.EditValue = Integer.Parse(root.Element("p12").Value)
             Catch
             End Try
             Try
-                GetTextEdit4().EditValue = Integer.Parse(root.Element("p3").Value)
+                TextEdit4.EditValue = Integer.Parse(root.Element("p3").Value)
             Catch
             End Try
             Try
-                GetTextEdit3().EditValue = Integer.Parse(root.Element("p4").Value)
+                TextEdit3.EditValue = Integer.Parse(root.Element("p4").Value)
             Catch
             End Try
             Try
                 ' Only these four lookups show the exception text to the user. Every other field
                 ' fails silently.
-                GetSearchLookUpEdit().EditValue = AppHelper.ParseIntOrNull(root.Element("p11").Value)
+                SearchLookUpEdit.EditValue = AppHelper.ParseIntOrNull(root.Element("p11").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetLookUpEdit().EditValue = AppHelper.ParseIntOrNull(root.Element("p13").Value)
+                LookUpEdit.EditValue = AppHelper.ParseIntOrNull(root.Element("p13").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetFourthLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p111").Value)
+                FourthLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element("p111").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetThirdLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p1111").Value)
+                ThirdLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element("p1111").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetTextEdit4().EditValue = Integer.Parse(root.Element("p3").Value)
+                TextEdit4.EditValue = Integer.Parse(root.Element("p3").Value)
             Catch
             End Try
             Try
-                GetTextEdit3().EditValue = Integer.Parse(root.Element("p4").Value)
+                TextEdit3.EditValue = Integer.Parse(root.Element("p4").Value)
             Catch
             End Try
             Try
-                GetTextEdit8().EditValue = Integer.Parse(root.Element("p6").Value)
+                TextEdit8.EditValue = Integer.Parse(root.Element("p6").Value)
             Catch
             End Try
             Try
-                GetTextEdit7().EditValue = Integer.Parse(root.Element("p7").Value)
+                TextEdit7.EditValue = Integer.Parse(root.Element("p7").Value)
             Catch
             End Try
             Try
-                GetSpinEdit().EditValue = Integer.Parse(root.Element("KEY_PLACEHOLDER").Value)
+                SpinEdit.EditValue = Integer.Parse(root.Element("KEY_PLACEHOLDER").Value)
             Catch
             End Try
             Try
                 ' Color.FromName does not throw on an unknown name. It returns a colour whose ARGB
                 ' value is 0, so a misspelt name makes the editor transparent black instead of
                 ' leaving it unchanged.
-                GetColorEdit().Color = Color.FromName(root.Element("p8").Value)
+                ColorEdit.Color = Color.FromName(root.Element("p8").Value)
             Catch
             End Try
             Try
-                GetColorEdit3().Color = Color.FromName(root.Element("p9").Value)
+                ColorEdit3.Color = Color.FromName(root.Element("p9").Value)
             Catch
             End Try
             Try
-                GetColorEdit2().Color = Color.FromName(root.Element("p10").Value)
+                ColorEdit2.Color = Color.FromName(root.Element("p10").Value)
             Catch
             End Try
             Try
                 ' Boolean.Parse accepts "True" or "False" in any case. "1" or "yes" throw, and the
                 ' checkbox keeps its state.
-                GetCheckEdit().Checked = Boolean.Parse(root.Element("p0").Value)
+                CheckEdit.Checked = Boolean.Parse(root.Element("p0").Value)
             Catch
             End Try
             Try
-                GetLookUpEdit2().EditValue = AppHelper.ParseIntOrNull(root.Element("p15").Value)
+                LookUpEdit2.EditValue = AppHelper.ParseIntOrNull(root.Element("p15").Value)
             Catch
             End Try
             Try
-                GetFourthTextBox().EditValue = Integer.Parse(root.Element("p49").Value)
+                FourthTextBox.EditValue = Integer.Parse(root.Element("p49").Value)
             Catch
             End Try
             Try
-                GetThirdTextBox().EditValue = Integer.Parse(root.Element("p411").Value)
+                ThirdTextBox.EditValue = Integer.Parse(root.Element("p411").Value)
             Catch
             End Try
             Try
-                GetSecondSpinner().EditValue = Integer.Parse(root.Element("p48").Value)
+                SecondSpinner.EditValue = Integer.Parse(root.Element("p48").Value)
             Catch
             End Try
             Try
-                GetFourthColorPicker().Color = Color.FromName(root.Element("p52").Value)
+                FourthColorPicker.Color = Color.FromName(root.Element("p52").Value)
             Catch
             End Try
             Try
-                GetSixthColorPicker().Color = Color.FromName(root.Element("p51").Value)
+                SixthColorPicker.Color = Color.FromName(root.Element("p51").Value)
             Catch
             End Try
             Try
-                GetFifthColorPicker().Color = Color.FromName(root.Element("p50").Value)
+                FifthColorPicker.Color = Color.FromName(root.Element("p50").Value)
             Catch
             End Try
             Try
-                GetSecondCheckBox().Checked = Boolean.Parse(root.Element("p25").Value)
+                SecondCheckBox.Checked = Boolean.Parse(root.Element("p25").Value)
             Catch
             End Try
             Try
-                GetSecondLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p23").Value)
+                SecondLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element("p23").Value)
             Catch
             End Try
             Try
-                GetTextEdit10().EditValue = Integer.Parse(root.Element("p103").Value)
+                TextEdit10.EditValue = Integer.Parse(root.Element("p103").Value)
             Catch
             End Try
             Try
-                GetTextEdit9().EditValue = Integer.Parse(root.Element("p105").Value)
+                TextEdit9.EditValue = Integer.Parse(root.Element("p105").Value)
             Catch
             End Try
             Try
-                GetSpinEdit2().EditValue = Integer.Parse(root.Element("p106").Value)
+                SpinEdit2.EditValue = Integer.Parse(root.Element("p106").Value)
             Catch
             End Try
             Try
                 ' Stored as the raw string with no parsing, so any content loads.
-                GetTextEdit11().EditValue = root.Element("p107").Value
+                TextEdit11.EditValue = root.Element("p107").Value
             Catch
             End Try
             Try
-                GetColorEdit4().Color = Color.FromName(root.Element("p108").Value)
+                ColorEdit4.Color = Color.FromName(root.Element("p108").Value)
             Catch
             End Try
             Try
-                GetCheckEdit2().Checked = Boolean.Parse(root.Element("p109").Value)
+                CheckEdit2.Checked = Boolean.Parse(root.Element("p109").Value)
             Catch
             End Try
             Try
-                GetSecondTextBox().EditValue = Integer.Parse(root.Element("p16").Value)
+                SecondTextBox.EditValue = Integer.Parse(root.Element("p16").Value)
             Catch
             End Try
             Try
-                GetFirstTextBox().EditValue = Integer.Parse(root.Element("p17").Value)
+                FirstTextBox.EditValue = Integer.Parse(root.Element("p17").Value)
             Catch
             End Try
             Try
-                GetFirstSpinner().EditValue = Integer.Parse(root.Element("p18").Value)
+                FirstSpinner.EditValue = Integer.Parse(root.Element("p18").Value)
             Catch
             End Try
             Try
-                GetFirstColorPicker().Color = Color.FromName(root.Element("p19").Value)
+                FirstColorPicker.Color = Color.FromName(root.Element("p19").Value)
             Catch
             End Try
             Try
-                GetThirdColorPicker().Color = Color.FromName(root.Element("p210").Value)
+                ThirdColorPicker.Color = Color.FromName(root.Element("p210").Value)
             Catch
             End Try
             Try
-                GetSecondColorPicker().Color = Color.FromName(root.Element("p20").Value)
+                SecondColorPicker.Color = Color.FromName(root.Element("p20").Value)
             Catch
             End Try
             Try
@@ -212,47 +212,47 @@ Partial Public NotInheritable Class OptionsForm4
             Catch
             End Try
             Try
-                GetFirstLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p28").Value)
+                FirstLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element("p28").Value)
             Catch
             End Try
             Try
-                GetSpinEdit4().EditValue = Integer.Parse(root.Element("p30").Value)
+                SpinEdit4.EditValue = Integer.Parse(root.Element("p30").Value)
             Catch
             End Try
             Try
-                GetSpinEdit3().EditValue = Integer.Parse(root.Element("p31").Value)
+                SpinEdit3.EditValue = Integer.Parse(root.Element("p31").Value)
             Catch
             End Try
             Try
                 ' p30 is read here as plain text. A non-numeric value still shows here even when
                 ' the spin edit above rejected it.
-                GetTextEdit13().Text = root.Element("p30").Value
+                TextEdit13.Text = root.Element("p30").Value
             Catch
             End Try
             Try
                 ' p9 is read as plain text here, while the colour editor above reads it as a
                 ' colour name.
-                GetTextEdit12().Text = root.Element("p9").Value
+                TextEdit12.Text = root.Element("p9").Value
             Catch
             End Try
             Try
-                GetCheckEdit4().Checked = Boolean.Parse(root.Element("p10").Value)
+                CheckEdit4.Checked = Boolean.Parse(root.Element("p10").Value)
             Catch
             End Try
             Try
-                GetCheckEdit3().Checked = Boolean.Parse(root.Element("p11").Value)
+                CheckEdit3.Checked = Boolean.Parse(root.Element("p11").Value)
             Catch
             End Try
             Try
-                GetThirdSpinner().EditValue = Integer.Parse(root.Element("p12").Value)
+                ThirdSpinner.EditValue = Integer.Parse(root.Element("p12").Value)
             Catch
             End Try
             Try
-                GetFifthTextBox().Text = root.Element("p33").Value
+                FifthTextBox.Text = root.Element("p33").Value
             Catch
             End Try
             Try
-                GetThirdCheckBox().Checked = Boolean.Parse(root.Element("p36").Value)
+                ThirdCheckBox.Checked = Boolean.Parse(root.Element("p36").Value)
             Catch
             End Try
         Catch ex As Exception

@@ -31,61 +31,61 @@ Partial Public NotInheritable Class OptionsForm4
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059553))
                     ' A Nothing EditValue makes .ToString() throw here, and the empty Catch
                     ' swallows it.
-                    xmlwrite.WriteString(GetTextEdit6().EditValue.ToString())
+                    xmlwrite.WriteString(TextEdit6.EditValue.ToString())
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059602))
-                    xmlwrite.WriteString(GetTextEdit5().EditValue.ToString())
+                    xmlwrite.WriteString(TextEdit5.EditValue.ToString())
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059529))
-                    xmlwrite.WriteString(GetTextEdit2().EditValue.ToString())
+                    xmlwrite.WriteString(TextEdit2.EditValue.ToString())
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059581))
-                    xmlwrite.WriteString(GetTextEdit().EditValue.ToString())
+                    xmlwrite.WriteString(TextEdit.EditValue.ToString())
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986413))
-                    xmlwrite.WriteString(GetTextEdit4().EditValue.ToString())
+                    xmlwrite.WriteString(TextEdit4.EditValue.ToString())
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986457))
-                    xmlwrite.WriteString(GetTextEdit3().EditValue.ToString())
+                    xmlwrite.WriteString(TextEdit3.EditValue.ToString())
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986532))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetLookUpEdit(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(LookUpEdit, False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144216835))
-                    xmlwrite.WriteString(AppHelper.GetSearchLookUpText(GetSearchLookUpEdit()))
+                    xmlwrite.WriteString(AppHelper.GetSearchLookUpText(SearchLookUpEdit))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144396810))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetFourthLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(FourthLookUp, False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986421))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetThirdLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(ThirdLookUp, False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -97,13 +97,13 @@ Partial Public NotInheritable Class OptionsForm4
                     ' EditValue is passed straight to WriteString and converted implicitly. A
                     ' Nothing value becomes a Nothing string and writes an empty element, where
                     ' the .ToString() calls above throw instead.
-                    xmlwrite.WriteString(GetTextEdit8().EditValue)
+                    xmlwrite.WriteString(TextEdit8.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057264))
-                    xmlwrite.WriteString(GetTextEdit7().EditValue)
+                    xmlwrite.WriteString(TextEdit7.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class OptionsForm4
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057305))
                     ' A numeric EditValue is converted with the current culture, so 1.5 is written
                     ' as "1,5" under a culture that uses a comma for decimals.
-                    xmlwrite.WriteString(GetSpinEdit().EditValue)
+                    xmlwrite.WriteString(SpinEdit.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -119,32 +119,32 @@ Partial Public NotInheritable Class OptionsForm4
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057320))
                     ' Color.Name gives the name of a known colour such as "Red", and otherwise the
                     ' ARGB value as eight hex digits, e.g. "ff8000c0".
-                    xmlwrite.WriteString(GetColorEdit().Color.Name)
+                    xmlwrite.WriteString(ColorEdit.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057292))
-                    xmlwrite.WriteString(GetColorEdit3().Color.Name)
+                    xmlwrite.WriteString(ColorEdit3.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057364))
-                    xmlwrite.WriteString(GetColorEdit2().Color.Name)
+                    xmlwrite.WriteString(ColorEdit2.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057353))
                     ' The Boolean is converted to the text "True" or "False".
-                    xmlwrite.WriteString(GetCheckEdit().Checked)
+                    xmlwrite.WriteString(CheckEdit.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143056802))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetLookUpEdit2(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(LookUpEdit2, False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -152,85 +152,85 @@ Partial Public NotInheritable Class OptionsForm4
                     ' Second block of eight, in the order OpenSecondDetailForm passes the same
                     ' controls.
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986473))
-                    xmlwrite.WriteString(GetFourthTextBox().EditValue)
+                    xmlwrite.WriteString(FourthTextBox.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986011))
-                    xmlwrite.WriteString(GetThirdTextBox().EditValue)
+                    xmlwrite.WriteString(ThirdTextBox.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143057699))
-                    xmlwrite.WriteString(GetSecondSpinner().EditValue)
+                    xmlwrite.WriteString(SecondSpinner.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986020))
-                    xmlwrite.WriteString(GetFourthColorPicker().Color.Name)
+                    xmlwrite.WriteString(FourthColorPicker.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986038))
-                    xmlwrite.WriteString(GetSixthColorPicker().Color.Name)
+                    xmlwrite.WriteString(SixthColorPicker.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986074))
-                    xmlwrite.WriteString(GetFifthColorPicker().Color.Name)
+                    xmlwrite.WriteString(FifthColorPicker.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986097))
-                    xmlwrite.WriteString(GetSecondCheckBox().Checked)
+                    xmlwrite.WriteString(SecondCheckBox.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986082))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetSecondLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(SecondLookUp, False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144261475))
-                    xmlwrite.WriteString(GetTextEdit10().EditValue)
+                    xmlwrite.WriteString(TextEdit10.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144261531))
-                    xmlwrite.WriteString(GetTextEdit9().EditValue)
+                    xmlwrite.WriteString(TextEdit9.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144261556))
-                    xmlwrite.WriteString(GetSpinEdit2().EditValue)
+                    xmlwrite.WriteString(SpinEdit2.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144261571))
-                    xmlwrite.WriteString(GetColorEdit4().Color.Name)
+                    xmlwrite.WriteString(ColorEdit4.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144261547))
-                    xmlwrite.WriteString(GetTextEdit11().EditValue)
+                    xmlwrite.WriteString(TextEdit11.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144261627))
-                    xmlwrite.WriteString(GetCheckEdit2().Checked)
+                    xmlwrite.WriteString(CheckEdit2.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -238,61 +238,61 @@ Partial Public NotInheritable Class OptionsForm4
                     ' Third block of eight, in the order OpenThirdDetailForm passes the same
                     ' controls.
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986140))
-                    xmlwrite.WriteString(GetSecondTextBox().EditValue)
+                    xmlwrite.WriteString(SecondTextBox.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986164))
-                    xmlwrite.WriteString(GetFirstTextBox().EditValue)
+                    xmlwrite.WriteString(FirstTextBox.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986197))
-                    xmlwrite.WriteString(GetFirstSpinner().EditValue)
+                    xmlwrite.WriteString(FirstSpinner.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986192))
-                    xmlwrite.WriteString(GetFirstColorPicker().Color.Name)
+                    xmlwrite.WriteString(FirstColorPicker.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986212))
-                    xmlwrite.WriteString(GetThirdColorPicker().Color.Name)
+                    xmlwrite.WriteString(ThirdColorPicker.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985736))
-                    xmlwrite.WriteString(GetSecondColorPicker().Color.Name)
+                    xmlwrite.WriteString(SecondColorPicker.Color.Name)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985765))
-                    xmlwrite.WriteString(GetFirstCheckBox().Checked)
+                    xmlwrite.WriteString(FirstCheckBox.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985812))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetFirstLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(FirstLookUp, False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985844))
-                    xmlwrite.WriteString(GetSpinEdit4().EditValue)
+                    xmlwrite.WriteString(SpinEdit4.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985878))
-                    xmlwrite.WriteString(GetSpinEdit3().EditValue)
+                    xmlwrite.WriteString(SpinEdit3.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -300,43 +300,43 @@ Partial Public NotInheritable Class OptionsForm4
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985860))
                     ' These three entries hold paths filled in by the browse handlers below, which
                     ' set Text, so Text is read here rather than EditValue.
-                    xmlwrite.WriteString(GetTextEdit13().Text)
+                    xmlwrite.WriteString(TextEdit13.Text)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985895))
-                    xmlwrite.WriteString(GetTextEdit12().Text)
+                    xmlwrite.WriteString(TextEdit12.Text)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985950))
-                    xmlwrite.WriteString(GetCheckEdit4().Checked)
+                    xmlwrite.WriteString(CheckEdit4.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985976))
-                    xmlwrite.WriteString(GetCheckEdit3().Checked)
+                    xmlwrite.WriteString(CheckEdit3.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985966))
-                    xmlwrite.WriteString(GetThirdSpinner().EditValue)
+                    xmlwrite.WriteString(ThirdSpinner.EditValue)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985523))
-                    xmlwrite.WriteString(GetThirdCheckBox().Checked)
+                    xmlwrite.WriteString(ThirdCheckBox.Checked)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985500))
-                    xmlwrite.WriteString(GetFifthTextBox().Text)
+                    xmlwrite.WriteString(FifthTextBox.Text)
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -385,11 +385,11 @@ Partial Public NotInheritable Class OptionsForm4
     ''' </summary>
     Private Sub OnFormLoad2(sender As Object, e As EventArgs)
         Try
-            GetSearchLookUpEdit().Properties.PopulateViewColumns()
-            GetSearchLookUpEdit().Properties.View.Columns(0).Visible = False
-            GetSearchLookUpEdit().Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
-            GetSearchLookUpEdit().Properties.View.BestFitColumns()
-            GetSearchLookUpEdit().ShowPopup()
+            SearchLookUpEdit.Properties.PopulateViewColumns()
+            SearchLookUpEdit.Properties.View.Columns(0).Visible = False
+            SearchLookUpEdit.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            SearchLookUpEdit.Properties.View.BestFitColumns()
+            SearchLookUpEdit.ShowPopup()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144261161) + ex.Message.ToString(), 10000)
         End Try
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class OptionsForm4
                 ' The eight controls themselves are passed in the same order as the first block in
                 ' SaveSettingsToXml. As an owned form, the editor stays above this window and
                 ' closes with it.
-                Dim fC = New StyleEditorForm(GetTextEdit8(), GetTextEdit7(), GetSpinEdit(), GetColorEdit(), GetColorEdit3(), GetColorEdit2(), GetCheckEdit(), GetLookUpEdit2())
+                Dim fC = New StyleEditorForm(TextEdit8, TextEdit7, SpinEdit, ColorEdit, ColorEdit3, ColorEdit2, CheckEdit, LookUpEdit2)
                 Me.AddOwnedForm(fC)
                 fC.Show()
             End If
@@ -414,21 +414,21 @@ Partial Public NotInheritable Class OptionsForm4
     Private Sub TrimFirstTextBox(sender As Object, e As EventArgs)
         ' The current text is passed in as the starting path, and whatever the browse call returns
         ' replaces it.
-        GetTextEdit13().Text = AppHelper.BrowseForExistingFile(GetTextEdit13().Text, False, String.Empty)
+        TextEdit13.Text = AppHelper.BrowseForExistingFile(TextEdit13.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimSecondTextBox(sender As Object, e As EventArgs)
-        GetTextEdit12().Text = AppHelper.BrowseForExistingFile(GetTextEdit12().Text, False, String.Empty)
+        TextEdit12.Text = AppHelper.BrowseForExistingFile(TextEdit12.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimThirdTextBox(sender As Object, e As EventArgs)
-        GetFifthTextBox().Text = AppHelper.BrowseForExistingFile(GetFifthTextBox().Text, False, String.Empty)
+        FifthTextBox.Text = AppHelper.BrowseForExistingFile(FifthTextBox.Text, False, String.Empty)
     End Sub
 
     Private Sub OpenSecondDetailForm(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144288287)) Then
-                Dim fC = New StyleEditorForm(GetFourthTextBox(), GetThirdTextBox(), GetSecondSpinner(), GetFourthColorPicker(), GetSixthColorPicker(), GetFifthColorPicker(), GetSecondCheckBox(), GetSecondLookUp())
+                Dim fC = New StyleEditorForm(FourthTextBox, ThirdTextBox, SecondSpinner, FourthColorPicker, SixthColorPicker, FifthColorPicker, SecondCheckBox, SecondLookUp)
                 Me.AddOwnedForm(fC)
                 fC.Show()
             End If
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class OptionsForm4
     Private Sub OpenThirdDetailForm(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144288287)) Then
-                Dim fC = New StyleEditorForm(GetSecondTextBox(), GetFirstTextBox(), GetFirstSpinner(), GetFirstColorPicker(), GetThirdColorPicker(), GetSecondColorPicker(), GetFirstCheckBox(), GetFirstLookUp())
+                Dim fC = New StyleEditorForm(SecondTextBox, FirstTextBox, FirstSpinner, FirstColorPicker, ThirdColorPicker, SecondColorPicker, FirstCheckBox, FirstLookUp)
                 Me.AddOwnedForm(fC)
                 fC.Show()
             End If

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class OptionsForm4
         Finally
             ' Translation runs in Finally so labels are still translated when loading fails part
             ' way. CloseForm(False) here also covers the case where no wait screen is open.
-            TranslationModule.TranslateForm(Me, GetBarManager(), Nothing)
+            TranslationModule.TranslateForm(Me, BarManager, Nothing)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -41,13 +41,13 @@ Partial Public NotInheritable Class OptionsForm4
     Private Sub InitializeControlTags()
         Try
             Dim criIcon As String
-            GetLookUpEdit().Tag = CallerVerifier.GetString2(-1142048965) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), CallerVerifier.GetString2(-1144209865) & DataAccess.FalseText, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit(), CStr(GetLookUpEdit().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            LookUpEdit.Tag = CallerVerifier.GetString2(-1142048965) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), CallerVerifier.GetString2(-1144209865) & DataAccess.FalseText, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(LookUpEdit, CStr(LookUpEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            GetSearchLookUpEdit().Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
+            SearchLookUpEdit.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
             ' This is the only list bound from the database rather than from a file, and it is
             ' given its own grid view to fill.
-            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUpEdit(), GetSearchLookUpEdit().Properties.View, CStr(GetSearchLookUpEdit().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit, SearchLookUpEdit.Properties.View, CStr(SearchLookUpEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
 
             FourthLookUp.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
             GridHelper.BindLookUpFromFile(FourthLookUp, CStr(FourthLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
@@ -66,8 +66,8 @@ Partial Public NotInheritable Class OptionsForm4
 
             ' The same string is shared by three lists so they always offer identical entries.
             ' Editing criIcon changes all three.
-            GetLookUpEdit2().Tag = criIcon
-            GridHelper.BindLookUpFromFile(GetLookUpEdit2(), CStr(GetLookUpEdit2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            LookUpEdit2.Tag = criIcon
+            GridHelper.BindLookUpFromFile(LookUpEdit2, CStr(LookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
             SecondLookUp.Tag = criIcon
             GridHelper.BindLookUpFromFile(SecondLookUp, CStr(SecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)

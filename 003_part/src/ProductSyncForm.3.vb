@@ -33,13 +33,13 @@ Partial Public NotInheritable Class ProductSyncForm
     End Function
 
     Private Sub OnClearLogClick(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.BindNoteColumn(ResultGrid, ResultView, False)
+        GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
 
 
     End Sub
 
     Private Sub OnLoadFolderClick(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.ExportGridToFile(ResultView, LoadProgress, StatusLabel, False, String.Empty, False)
+        GridHelper.ExportGridToFile(ResultGridView, LoadProgress, StatusLabel, False, String.Empty, False)
 
 
     End Sub
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class ProductSyncForm
                 ' loop runs on the UI thread.
                 Windows.Forms.Application.DoEvents()
 
-                GridHelper.AddTimestampedLogRow(_exportItems(i), ResultView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(_exportItems(i), ResultGridView, Nothing, String.Empty, False)
 
             Next
 
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class ProductSyncForm
             _fileTable.PrimaryKey = New DataColumn() {_fileTable.Columns("ItemsTransportNum")}
 
             If _fileTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow("Żadne zlecenie nie spełnia wymagań!", ResultView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow("Żadne zlecenie nie spełnia wymagań!", ResultGridView, Nothing, String.Empty, False)
                 Exit Sub
             End If
 
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class ProductSyncForm
     End Sub
 
     Private Sub OnResetLogClick(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.BindNoteColumn(ResultGrid, ResultView, False)
+        GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
     End Sub
 
     Private Sub OnOpenReportClick(ByVal sender As Object, ByVal e As EventArgs)
@@ -163,8 +163,8 @@ Partial Public NotInheritable Class ProductSyncForm
             client.Credentials = New Net.NetworkCredential(DataAccess.SettingsKey.GetValue("login", String.Empty).ToString, DataAccess.SettingsKey.GetValue("passwd", String.Empty).ToString)
             client.Connect()
 
-            GridHelper.BindNoteColumn(ResultGrid, ResultView, False)
-            GridHelper.AddTimestampedLogRow("Nawiązano połączenie...", ResultView, Nothing, String.Empty, False)
+            GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
+            GridHelper.AddTimestampedLogRow("Nawiązano połączenie...", ResultGridView, Nothing, String.Empty, False)
 
             ExportButton.Visible = True
             ExportButton.Text = TranslationModule.Translate("Trwa przetwarzanie zleceń sprzedażowych...")
@@ -200,26 +200,26 @@ Partial Public NotInheritable Class ProductSyncForm
 
                         nazwa = AppHelper.CombineUrlSegments(katalogGrafikPlytAutorun, nazwa)
 
-                        GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultGridView, Nothing, String.Empty, False)
 
                         client.UploadFile(odbiorca, nazwa)
 
                     Else
-                        GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD " & item("SciezkaDoPliku") & " nie istnieje!", ResultView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD " & item("SciezkaDoPliku") & " nie istnieje!", ResultGridView, Nothing, String.Empty, False)
                     End If
 
                 End If
             Next
 
 
-            GridHelper.AddTimestampedLogRow("Zakończono przetwarzanie zleceń sprzedażowych dla dysku wirtualnego CD...", ResultView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow("Zakończono przetwarzanie zleceń sprzedażowych dla dysku wirtualnego CD...", ResultGridView, Nothing, String.Empty, False)
 
             ' Second pass covers rows where the function returns 2, which are logged as manual
             ' modifications.
             _dataFilePath = "pt.nazwapliku IS NOT NULL AND (pt.płytaCD > 0 AND pt.płytaCD IS NOT NULL) AND dbo.FN_ALMELIX_OpakowaniaSerwisy(ItemsTransportnum) = 2 AND KategoriaID= " & DataAccess.ConfigFileName & " AND TypSerwisu = " & DataAccess.AppDataFolderName & " "
             _fileTable = DataAccess2.FillDataTable(_dataFilePath, "FileTable")
 
-            GridHelper.AddTimestampedLogRow("Trwa przetwarzanie zleceń sprzedażowych modyfikacja ręczna...", ResultView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow("Trwa przetwarzanie zleceń sprzedażowych modyfikacja ręczna...", ResultGridView, Nothing, String.Empty, False)
             For Each item In _fileTable.Rows
 
                 Windows.Forms.Application.DoEvents()
@@ -234,12 +234,12 @@ Partial Public NotInheritable Class ProductSyncForm
 
                         nazwa = AppHelper.CombineUrlSegments(katalogGrafikPlytAutorun, nazwa)
 
-                        GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultGridView, Nothing, String.Empty, False)
 
                         client.UploadFile(odbiorca, nazwa)
 
                     Else
-                        GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD do modyfikacji " & item("SciezkaDoPliku") & " nie istnieje!", ResultView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD do modyfikacji " & item("SciezkaDoPliku") & " nie istnieje!", ResultGridView, Nothing, String.Empty, False)
                     End If
 
                 End If
@@ -248,9 +248,9 @@ Partial Public NotInheritable Class ProductSyncForm
 
             client.Disconnect()
 
-            GridHelper.AddTimestampedLogRow("Zakończono wysyłanie...", ResultView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow("Zakończono wysyłanie...", ResultGridView, Nothing, String.Empty, False)
         Catch ex As Exception
-            GridHelper.AddTimestampedLogRow(ex.Message.ToString, ResultView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString, ResultGridView, Nothing, String.Empty, False)
         Finally
             ExportButton.Visible = False
             ExportButton.Text = TranslationModule.Translate("BREAK")
@@ -300,8 +300,8 @@ Partial Public NotInheritable Class ProductSyncForm
                 ' conversion.
                 FTtopt.TransferMode = TransferMode.Binary
 
-                GridHelper.BindNoteColumn(ResultGrid, ResultView, False)
-                GridHelper.AddTimestampedLogRow("Nawiązano połączenie...", ResultView, Nothing, String.Empty, False)
+                GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
+                GridHelper.AddTimestampedLogRow("Nawiązano połączenie...", ResultGridView, Nothing, String.Empty, False)
 
                 ExportButton.Visible = True
                 ExportButton.Text = TranslationModule.Translate("Trwa przetwarzanie zleceń sprzedażowych...")
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
                             ' This line is logged before the transfer starts. A failed transfer
                             ' adds a separate "nie wysłano" line after it.
-                            GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultGridView, Nothing, String.Empty, False)
 
                             Dim transferResult As TransferOperationResult
                             ' Passing False keeps the local file after upload.
@@ -342,24 +342,24 @@ Partial Public NotInheritable Class ProductSyncForm
                                 transferResult.Check()
 
                             Catch ex As Exception
-                                GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " nie wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultView, Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " nie wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultGridView, Nothing, String.Empty, False)
                             End Try
 
                         Else
-                            GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD " & item("SciezkaDoPliku") & " nie istnieje!", ResultView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD " & item("SciezkaDoPliku") & " nie istnieje!", ResultGridView, Nothing, String.Empty, False)
                         End If
 
                     End If
                 Next
 
 
-                GridHelper.AddTimestampedLogRow("Zakończono przetwarzanie zleceń sprzedażowych dla dysku wirtualnego CD...", ResultView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow("Zakończono przetwarzanie zleceń sprzedażowych dla dysku wirtualnego CD...", ResultGridView, Nothing, String.Empty, False)
 
                 _dataFilePath = "pt.nazwapliku IS NOT NULL AND (pt.płytaCD > 0 AND pt.płytaCD IS NOT NULL) AND dbo.FN_ALMELIX_OpakowaniaSerwisy(ItemsTransportnum) = 2 AND KategoriaID= " & DataAccess.ConfigFileName & " AND TypSerwisu = " & DataAccess.AppDataFolderName & " "
 
                 _fileTable = DataAccess2.FillDataTable(_dataFilePath, "FileTable")
 
-                GridHelper.AddTimestampedLogRow("Trwa przetwarzanie zleceń sprzedażowych modyfikacja ręczna...", ResultView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow("Trwa przetwarzanie zleceń sprzedażowych modyfikacja ręczna...", ResultGridView, Nothing, String.Empty, False)
                 For Each item In _fileTable.Rows
 
                     Windows.Forms.Application.DoEvents()
@@ -374,7 +374,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
                             nazwa = AppHelper.CombineUrlSegments(katalogGrafikPlytAutorun, nazwa)
 
-                            GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultGridView, Nothing, String.Empty, False)
 
                             Dim transferResult As TransferOperationResult
                             transferResult = session.PutFiles(odbiorca, nazwa, False, FTtopt)
@@ -384,12 +384,12 @@ Partial Public NotInheritable Class ProductSyncForm
                                 transferResult.Check()
 
                             Catch ex As Exception
-                                GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " nie wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultView, Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow("Grafiki ALMELIX CD " & item("nazwaPliku") & " nie wysłano na serwer FTP: ->" & odbiorca & " -> " & nazwa & ".", ResultGridView, Nothing, String.Empty, False)
 
                             End Try
 
                         Else
-                            GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD do modyfikacji " & item("SciezkaDoPliku") & " nie istnieje!", ResultView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow("Tytuł ALMELIX CD do modyfikacji " & item("SciezkaDoPliku") & " nie istnieje!", ResultGridView, Nothing, String.Empty, False)
                         End If
 
                     End If
@@ -399,10 +399,10 @@ Partial Public NotInheritable Class ProductSyncForm
             End Using
 
 
-            GridHelper.AddTimestampedLogRow("Zakończono wysyłanie...", ResultView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow("Zakończono wysyłanie...", ResultGridView, Nothing, String.Empty, False)
 
         Catch ex As Exception
-            GridHelper.AddTimestampedLogRow(ex.Message.ToString, ResultView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString, ResultGridView, Nothing, String.Empty, False)
         Finally
             ExportButton.Visible = False
             ExportButton.Text = TranslationModule.Translate("BREAK")
@@ -423,10 +423,10 @@ Partial Public NotInheritable Class ProductSyncForm
 
     Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            GridHelper.BindNoteColumn(ResultGrid, ResultView, False)
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate("Rozpoczęto dodawanie wyceny wartości płyty...CD"), ResultView, Nothing, String.Empty, False)
+            GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate("Rozpoczęto dodawanie wyceny wartości płyty...CD"), ResultGridView, Nothing, String.Empty, False)
 
-            WooCommerceSync.SyncValuations(ResultView)
+            WooCommerceSync.SyncValuations(ResultGridView)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -436,16 +436,16 @@ Partial Public NotInheritable Class ProductSyncForm
 
 
     Private Sub OnRefreshAllClick(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.BindNoteColumn(ResultGrid, ResultView, False)
-        GridHelper.AddTimestampedLogRow(TranslationModule.Translate("Rozpoczęto dodawanie wyceny wartości płyty...CD"), ResultView, Nothing, String.Empty, False)
+        GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
+        GridHelper.AddTimestampedLogRow(TranslationModule.Translate("Rozpoczęto dodawanie wyceny wartości płyty...CD"), ResultGridView, Nothing, String.Empty, False)
 
-        WooCommerceSync.ImportValuations(ResultView)
+        WooCommerceSync.ImportValuations(ResultGridView)
 
 
     End Sub
 
     Private Sub OnSelectTabClick(ByVal sender As Object, ByVal e As EventArgs)
-        MainTabControl.SelectedTabPage = SummaryTab
+        DetailTabs.SelectedTabPage = SummaryTab
 
         HelpButton.Enabled = False
 

@@ -2,34 +2,34 @@ Partial Public NotInheritable Class ProductSyncForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub RunBasicSync(sender As Object, e As EventArgs)
-        XtraTabbedMdiManager2.SelectedTabPage = SummaryTab
+        DetailTabs.SelectedTabPage = SummaryTab
         UndoButton.Enabled = False
         WooCommerceSync.ClearGridAsync()
         UndoButton.Enabled = True
     End Sub
     Private Sub RunSyncWithOverwrite(sender As Object, e As EventArgs)
-        XtraTabbedMdiManager2.SelectedTabPage = SummaryTab
+        DetailTabs.SelectedTabPage = SummaryTab
         ButtonEx11.Enabled = False
         ' The two overwrite handlers differ only in this flag.
-        WooCommerceSync.SetGridStateAsync(PcID, True)
+        WooCommerceSync.SetGridStateAsync(ResultGridView, True)
         ButtonEx11.Enabled = True
     End Sub
     Private Sub RunSyncWithoutOverwrite(sender As Object, e As EventArgs)
-        XtraTabbedMdiManager2.SelectedTabPage = SummaryTab
+        DetailTabs.SelectedTabPage = SummaryTab
         FilterButton.Enabled = False
-        WooCommerceSync.SetGridStateAsync(PcID, False)
+        WooCommerceSync.SetGridStateAsync(ResultGridView, False)
         FilterButton.Enabled = True
     End Sub
     Private Sub RunTermSyncWithOverwrite(sender As Object, e As EventArgs)
-        XtraTabbedMdiManager2.SelectedTabPage = SummaryTab
+        DetailTabs.SelectedTabPage = SummaryTab
         ValidateButton.Enabled = False
-        WooCommerceSync.SetGridSelectionAsync(PcID, True)
+        WooCommerceSync.SetGridSelectionAsync(ResultGridView, True)
         ValidateButton.Enabled = True
     End Sub
     Private Sub RunTermSyncWithoutOverwrite(sender As Object, e As EventArgs)
-        XtraTabbedMdiManager2.SelectedTabPage = SummaryTab
+        DetailTabs.SelectedTabPage = SummaryTab
         ConfigButton.Enabled = False
-        WooCommerceSync.SetGridSelectionAsync(PcID, False)
+        WooCommerceSync.SetGridSelectionAsync(ResultGridView, False)
         ConfigButton.Enabled = True
     End Sub
     ''' <summary>

@@ -28,8 +28,8 @@ Partial Public NotInheritable Class ProductSyncForm
                 Exit Sub
             End If
 
-            GridHelper.BindNoteColumn(ResultGrid, LogView, False)
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate("Starting synchronization"), LogView, Nothing, String.Empty, False)
+            GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate("Starting synchronization"), ResultGridView, Nothing, String.Empty, False)
 
             ' This only warns. The run continues when no folder is set.
             If _outputFolder = String.Empty Then
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ProductSyncForm
             If DataAccess.SettingsKey.GetValue("WooCommerceDiagnostic", False) = 1 Then
                 Dim CategoryIndex As Integer = 0
                 DataAccess2.ExecuteNonQueryWithProgress(CallerVerifier.GetString2(-1142943468) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1143091239) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1144100262), String.Empty, CategoryIndex, 30)
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143091294) & CategoryIndex.ToString() & CallerVerifier.GetString2(-1143091399), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143091294) & CategoryIndex.ToString() & CallerVerifier.GetString2(-1143091399), ResultGridView, Nothing, String.Empty, False)
             End If
 
             Dim i As Integer = 0
@@ -80,30 +80,30 @@ Partial Public NotInheritable Class ProductSyncForm
                     _fileTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1144031639))
 
                     If _fileTable Is Nothing Then
-                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), LogView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), ResultGridView, Nothing, String.Empty, False)
                         Exit Sub
                     End If
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943211) & _fileTable.Rows.Count & CallerVerifier.GetString2(-1142942772), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943211) & _fileTable.Rows.Count & CallerVerifier.GetString2(-1142942772), ResultGridView, Nothing, String.Empty, False)
                     _fileTable.PrimaryKey = New DataColumn() {_fileTable.Columns(CallerVerifier.GetString2(-1144101327))}
 
                     For Each dr In _fileTable.Rows
                         i += 1
 
-                        GridHelper.AddTimestampedLogRow(i.ToString & "/" & _fileTable.Rows.Count & CallerVerifier.GetString2(-1142942805) & dr("COD_ITM") & CallerVerifier.GetString2(-1142942878) & dr("ART_DES"), LogView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(i.ToString & "/" & _fileTable.Rows.Count & CallerVerifier.GetString2(-1142942805) & dr("COD_ITM") & CallerVerifier.GetString2(-1142942878) & dr("ART_DES"), ResultGridView, Nothing, String.Empty, False)
 
                         If Await WooCommerceSync.UpdateVisibilityAsync(CInt(dr(CallerVerifier.GetString2(-1144101327))), CStr(dr("COD_ITM")), CaseCheck.Checked, CaseCheck.Checked) Then
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942856) & dr("COD_ITM") & CallerVerifier.GetString2(-1144186110), LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942856) & dr("COD_ITM") & CallerVerifier.GetString2(-1144186110), ResultGridView, Nothing, String.Empty, False)
                         Else
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942969) & dr("COD_ITM") & CallerVerifier.GetString2(-1144186110), LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942969) & dr("COD_ITM") & CallerVerifier.GetString2(-1144186110), ResultGridView, Nothing, String.Empty, False)
                         End If
 
                     Next
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942558), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942558), ResultGridView, Nothing, String.Empty, False)
                     Exit Sub
 
                 Catch ex As Exception
-                    GridHelper.AddTimestampedLogRow(ex.Message.ToString, LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(ex.Message.ToString, ResultGridView, Nothing, String.Empty, False)
                 End Try
             End If
 
@@ -129,12 +129,12 @@ Partial Public NotInheritable Class ProductSyncForm
             Dim ProductIds As List(Of Integer) = New List(Of Integer)
             ProductIds = DataAccess.ReadIntList(CallerVerifier.GetString2(-1144044582) & IIf(RemoteSync.IsDisabled, CallerVerifier.GetString2(-1143090625), String.Empty) & CallerVerifier.GetString2(-1142942643) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1143091239) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1144100262))
 
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142942660)), LogView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142942660)), ResultGridView, Nothing, String.Empty, False)
 
             Dim Categories As List(Of v3.ProductCategory) = New List(Of v3.ProductCategory)
             Categories = Await WooCommerceSync.GetAllProductCategoryAsync(wcObject, 100)
 
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143798706)), LogView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143798706)), ResultGridView, Nothing, String.Empty, False)
 
             Dim Category As v3.ProductCategory = New v3.ProductCategory
             Dim CategoryImage As v2.ProductCategoryImage = New v2.ProductCategoryImage
@@ -143,7 +143,7 @@ Partial Public NotInheritable Class ProductSyncForm
             Dim CategoryTable As DataTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1144031639))
 
             If CategoryTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow("No active categories are found", LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow("No active categories are found", ResultGridView, Nothing, String.Empty, False)
                 Exit Sub
             End If
 
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class ProductSyncForm
             CategoryTable = WooCommerceSync.PrepareCategoryTable(CategoryTable)
 
             If CategoryTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942382), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942382), ResultGridView, Nothing, String.Empty, False)
                 Exit Sub
             End If
 
@@ -171,24 +171,24 @@ Partial Public NotInheritable Class ProductSyncForm
 
             If EnableCheck.Checked Then
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942045), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942045), ResultGridView, Nothing, String.Empty, False)
 
                 If SortCheck.Checked Then
                     Dim CategoriesForDelete As BatchObject(Of v3.ProductCategory) = Categories.Cast(Of BatchObject(Of v3.ProductCategory))()
                     Await wcObject.Category.DeleteRange(CategoriesForDelete)
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942096), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942096), ResultGridView, Nothing, String.Empty, False)
                 Else
 
                     For Each Category In Categories
                         If Category.name <> CategoryName And Category.name <> categoryDefault Then
                             Await wcObject.Category.Delete(Category.id, True)
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942159) & Category.id & " - " & Category.name, LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142942159) & Category.id & " - " & Category.name, ResultGridView, Nothing, String.Empty, False)
                         End If
                     Next
 
                 End If
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941726), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941726), ResultGridView, Nothing, String.Empty, False)
 
                 Dim i_c As Integer = 1
                 Dim BatchDone As Boolean = False
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class ProductSyncForm
                                 ' whole run stops here, and any categories already created stay on
                                 ' the store.
                                 If parentId = 0 Then
-                                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143794562) & catRow(CallerVerifier.GetString2(-1144249907)) & CallerVerifier.GetString2(-1142941773) & catRow(CallerVerifier.GetString2(-1143203453)), LogView, Nothing, String.Empty, False)
+                                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143794562) & catRow(CallerVerifier.GetString2(-1144249907)) & CallerVerifier.GetString2(-1142941773) & catRow(CallerVerifier.GetString2(-1143203453)), ResultGridView, Nothing, String.Empty, False)
                                     Exit Sub
                                 End If
                                 Category.parent = CULng(parentId)
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class ProductSyncForm
                             catRow(CallerVerifier.GetString2(-1143798479)) = Category.id
                             catRow.EndEdit()
 
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941912) & Category.id & " - " & Category.name, LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941912) & Category.id & " - " & Category.name, ResultGridView, Nothing, String.Empty, False)
                         End If
                     Next
                     i_c += 1
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
             Else
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941457), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941457), ResultGridView, Nothing, String.Empty, False)
 
                 ' Existing remote categories are linked to local rows by slug. A category is
                 ' linked only when its slug is numeric and equals a COD_CAT key. All others are
@@ -249,13 +249,13 @@ Partial Public NotInheritable Class ProductSyncForm
                 For Each Category In Categories
                     If Category.name <> CategoryName And Category.name <> categoryDefault Then
                         If Category.slug = String.Empty Then
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941518) & Category.id & " - " & Category.name & CallerVerifier.GetString2(-1142941549), LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941518) & Category.id & " - " & Category.name & CallerVerifier.GetString2(-1142941549), ResultGridView, Nothing, String.Empty, False)
                         ElseIf Not IsNumeric(Category.slug) Then
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941518) & Category.id & " - " & Category.name & CallerVerifier.GetString2(-1142941580) & Category.slug, LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941518) & Category.id & " - " & Category.name & CallerVerifier.GetString2(-1142941580) & Category.slug, ResultGridView, Nothing, String.Empty, False)
                         Else
                             foundRow = CategoryTable.Rows.Find(Category.slug)
                             If foundRow Is Nothing Then
-                                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941518) & Category.id & " - " & Category.name & CallerVerifier.GetString2(-1142941215), LogView, Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941518) & Category.id & " - " & Category.name & CallerVerifier.GetString2(-1142941215), ResultGridView, Nothing, String.Empty, False)
                             Else
                                 foundRow.BeginEdit()
                                 foundRow(CallerVerifier.GetString2(-1143798479)) = Category.id
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class ProductSyncForm
                         End If
                     End If
                 Next
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941266), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941266), ResultGridView, Nothing, String.Empty, False)
 
             End If
 
@@ -275,15 +275,15 @@ Partial Public NotInheritable Class ProductSyncForm
             ' list products that are gone, and 362 uses them only to find the old id to delete.
             Dim Products As List(Of v3.Product) = Await WooCommerceSync.GetProductsAsync(wcObject, 100)
 
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142941313)), LogView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142941313)), ResultGridView, Nothing, String.Empty, False)
 
             Dim ProductTable As DataTable = WooCommerceSync.BuildProductTable(Products)
             If ProductTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941396), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941396), ResultGridView, Nothing, String.Empty, False)
                 Exit Sub
             End If
 
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940929), LogView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940929), ResultGridView, Nothing, String.Empty, False)
 
             ' GroupCheck removes every remote product in one call. Otherwise only remote products
             ' whose code is missing from the local list are deleted.
@@ -292,25 +292,25 @@ Partial Public NotInheritable Class ProductSyncForm
                 Dim productsForDelete As BatchObject(Of v3.Product) = Products.Cast(Of BatchObject(Of v3.Product))()
                 Await wcObject.Product.DeleteRange(productsForDelete)
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941004), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941004), ResultGridView, Nothing, String.Empty, False)
             Else
 
                 _dataFilePath = CallerVerifier.GetString2(-1144044582) & IIf(RemoteSync.IsDisabled, CallerVerifier.GetString2(-1143090625), String.Empty) & CallerVerifier.GetString2(-1142941107) & CallerVerifier.GetString2(-1142943074) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                 _fileTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1144031639))
 
                 If _fileTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941173), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941173), ResultGridView, Nothing, String.Empty, False)
                     Exit Sub
                 End If
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940714), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940714), ResultGridView, Nothing, String.Empty, False)
                 _fileTable.PrimaryKey = New DataColumn() {_fileTable.Columns("COD_ITM")}
 
                 For Each ProductRowValue In ProductTable.Rows
                     foundRow = _fileTable.Rows.Find(ProductRowValue(CallerVerifier.GetString2(-1143130238)))
                     If foundRow Is Nothing Then
                         Await wcObject.Product.Delete(CULng(ProductRowValue(CallerVerifier.GetString2(-1144101327))), True)
-                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940815) & ProductRowValue(CallerVerifier.GetString2(-1143130238)) & " - " & ProductRowValue(CallerVerifier.GetString2(-1143740029)), LogView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940815) & ProductRowValue(CallerVerifier.GetString2(-1143130238)) & " - " & ProductRowValue(CallerVerifier.GetString2(-1143740029)), ResultGridView, Nothing, String.Empty, False)
                     End If
                 Next
 
@@ -341,11 +341,11 @@ Partial Public NotInheritable Class ProductSyncForm
                 _fileTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1144031639))
 
                 If _fileTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), ResultGridView, Nothing, String.Empty, False)
                     Exit Sub
                 End If
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940413), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940413), ResultGridView, Nothing, String.Empty, False)
                 _fileTable.PrimaryKey = New DataColumn() {_fileTable.Columns(CallerVerifier.GetString2(-1144101327))}
                 ' This column receives the new remote product id at 494.
                 DataAccess.AddIntColumn(_fileTable, CallerVerifier.GetString2(-1143798479), -1, False, 0, False)
@@ -353,17 +353,17 @@ Partial Public NotInheritable Class ProductSyncForm
                 _dataFilePath = CallerVerifier.GetString2(-1142939920) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                 Dim AttributeTable As DataTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1143795371))
                 If AttributeTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940066), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940066), ResultGridView, Nothing, String.Empty, False)
                 Else
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142939667), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142939667), ResultGridView, Nothing, String.Empty, False)
                 End If
 
                 _dataFilePath = CallerVerifier.GetString2(-1142939690) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                 Dim TermTable As DataTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1143795166))
                 If TermTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142939903), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142939903), ResultGridView, Nothing, String.Empty, False)
                 Else
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890298), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890298), ResultGridView, Nothing, String.Empty, False)
                 End If
 
                 Dim Tags As List(Of v3.ProductTag) = New List(Of v3.ProductTag)
@@ -371,26 +371,26 @@ Partial Public NotInheritable Class ProductSyncForm
 
                 If DataAccess.SettingsKey.GetValue("WooCommerceUploadTags", False) = 1 Then
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890339), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890339), ResultGridView, Nothing, String.Empty, False)
                     Tags = Await WooCommerceSync.GetTagsAsync(wcObject, 100)
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890424) & Tags.Count.ToString() & CallerVerifier.GetString2(-1142890455), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890424) & Tags.Count.ToString() & CallerVerifier.GetString2(-1142890455), ResultGridView, Nothing, String.Empty, False)
 
                     ' All remote tags are removed, either in one batch or one at a time. They are
                     ' then read again, so TagTable reflects what is left on the store.
                     If SortCheck.Checked Then
                         Dim TagBatch As BatchObject(Of v3.ProductTag) = Tags.Cast(Of BatchObject(Of v3.ProductTag))()
                         Await wcObject.Tag.DeleteRange(TagBatch)
-                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890492), LogView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890492), ResultGridView, Nothing, String.Empty, False)
                     Else
                         For LineIndex As Integer = 0 To Tags.Count - 1
                             Await wcObject.Tag.Delete(Tags(LineIndex).id, False)
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890047) & Tags(LineIndex).name, LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890047) & Tags(LineIndex).name, ResultGridView, Nothing, String.Empty, False)
                         Next
                     End If
 
                     Tags = Await WooCommerceSync.GetTagsAsync(wcObject, 100)
                     TagTable = WooCommerceSync.BuildProductTable(Tags)
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890100), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142890100), ResultGridView, Nothing, String.Empty, False)
                 End If
 
                 Dim CategoryLines As List(Of v3.ProductCategoryLine) = New List(Of v3.ProductCategoryLine)
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
                     ImageIndex += 1
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144074022) & ImageIndex & "/" & _failedCount & CallerVerifier.GetString2(-1142890159) & ImageRowValue("COD_ITM"), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144074022) & ImageIndex & "/" & _failedCount & CallerVerifier.GetString2(-1142890159) & ImageRowValue("COD_ITM"), ResultGridView, Nothing, String.Empty, False)
 
                     ' When the code is not on the store, ProductBatchIndex is 0, which means
                     ' nothing is deleted before the Add.
@@ -437,7 +437,7 @@ Partial Public NotInheritable Class ProductSyncForm
                         ImageSources.Add(ViewRow(CallerVerifier.GetString2(-1144235139)))
                     Next
 
-                    Images = WooCommerceSync.BuildProductImageList(Nothing, ImageSources, CStr(ImageRowValue("COD_ITM")), LogView)
+                    Images = WooCommerceSync.BuildProductImageList(Nothing, ImageSources, CStr(ImageRowValue("COD_ITM")), ResultGridView)
                     Product.images = Images
 
                     ImageUrls.Clear()
@@ -560,7 +560,7 @@ Partial Public NotInheritable Class ProductSyncForm
                     ' deleted and then added again, so its remote id changes on every run.
                     If ProductBatchIndex > 0 AndAlso Not GroupCheck.Checked Then
                         Await wcObject.Product.Delete(CULng(ProductBatchIndex), True)
-                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889777) & ProductBatchIndex & " - " & ImageFileName, LogView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889777) & ProductBatchIndex & " - " & ImageFileName, ResultGridView, Nothing, String.Empty, False)
                     End If
 
                     ' Add returns the created product, which carries the new id stored below.
@@ -570,10 +570,10 @@ Partial Public NotInheritable Class ProductSyncForm
                     ImageRowValue(CallerVerifier.GetString2(-1143798479)) = Product.id
                     ImageRowValue.EndEdit()
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143797453) & ImageRowValue("COD_ITM") & CallerVerifier.GetString2(-1142889850), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143797453) & ImageRowValue("COD_ITM") & CallerVerifier.GetString2(-1142889850), ResultGridView, Nothing, String.Empty, False)
                 Next
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889881), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889881), ResultGridView, Nothing, String.Empty, False)
             End If
 
             If ExpandCheck.Checked Then
@@ -582,30 +582,30 @@ Partial Public NotInheritable Class ProductSyncForm
                 _fileTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1144031639))
 
                 If _fileTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), ResultGridView, Nothing, String.Empty, False)
                     Exit Sub
                 End If
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940413), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940413), ResultGridView, Nothing, String.Empty, False)
                 _fileTable.PrimaryKey = New DataColumn() {_fileTable.Columns(CallerVerifier.GetString2(-1144101327))}
 
                 _dataFilePath = CallerVerifier.GetString2(-1142889483)
                 Dim TagRowTable As DataTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1144031639))
 
                 If TagRowTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142943168), ResultGridView, Nothing, String.Empty, False)
                     Exit Sub
                 End If
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940413), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940413), ResultGridView, Nothing, String.Empty, False)
                 TagRowTable.PrimaryKey = New DataColumn() {TagRowTable.Columns(CallerVerifier.GetString2(-1144101327))}
 
                 _dataFilePath = CallerVerifier.GetString2(-1142889663) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                 Dim TagLinkTable As DataTable = DataAccess2.FillDataTable(_dataFilePath, CallerVerifier.GetString2(-1143794837))
                 If TagLinkTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889306), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889306), ResultGridView, Nothing, String.Empty, False)
                 Else
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889345), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889345), ResultGridView, Nothing, String.Empty, False)
                 End If
 
                 ' Products are read again because the upload step gave them new ids. ProductTable
@@ -613,26 +613,26 @@ Partial Public NotInheritable Class ProductSyncForm
                 ' into Products.
                 Products = Await WooCommerceSync.GetProductsAsync(wcObject, 100)
 
-                GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142889422)), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142889422)), ResultGridView, Nothing, String.Empty, False)
 
                 ProductTable = WooCommerceSync.BuildProductTable(Products)
                 If ProductTable Is Nothing Then
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941396), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142941396), ResultGridView, Nothing, String.Empty, False)
                     Exit Sub
                 End If
 
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940929), LogView, Nothing, String.Empty, False)
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142888961), LogView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142940929), ResultGridView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142888961), ResultGridView, Nothing, String.Empty, False)
 
                 Dim ProductIdsToDelete As List(Of ULong) = New List(Of ULong)
                 Dim CategoryIdsToDelete As List(Of ULong) = New List(Of ULong)
 
                 For Each DeleteValue In _fileTable.Rows
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889036) & DeleteValue("COD_ITM"), LogView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889036) & DeleteValue("COD_ITM"), ResultGridView, Nothing, String.Empty, False)
 
                     foundRow = ProductTable.Rows.Find(DeleteValue("COD_ITM"))
                     If foundRow Is Nothing Then
-                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142144658) & DeleteValue("COD_ITM") & CallerVerifier.GetString2(-1142889125), LogView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142144658) & DeleteValue("COD_ITM") & CallerVerifier.GetString2(-1142889125), ResultGridView, Nothing, String.Empty, False)
                     Else
                         ' The index column read here is used as a position in Products, not as a
                         ' remote id.
@@ -651,7 +651,7 @@ Partial Public NotInheritable Class ProductSyncForm
                             ' id, and results of 0 or less are dropped.
                             Dim ErrorText As String = SqlClauseBuilder.FindRowValue(TagRowTable, "COD_ITM", CInt(DeleteRow(CallerVerifier.GetString2(-1143134518))))
                             If ErrorText = String.Empty Then
-                                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889180) & DeleteRow(CallerVerifier.GetString2(-1143134518)) & CallerVerifier.GetString2(-1142888723), LogView, Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142889180) & DeleteRow(CallerVerifier.GetString2(-1143134518)) & CallerVerifier.GetString2(-1142888723), ResultGridView, Nothing, String.Empty, False)
                             Else
                                 Dim RetryCount As Integer = SqlClauseBuilder.FindIntValueByKey(ProductTable, CallerVerifier.GetString2(-1144101327), ErrorText)
                                 If RetryCount > 0 Then
@@ -666,7 +666,7 @@ Partial Public NotInheritable Class ProductSyncForm
                             Product.cross_sell_ids = ProductIdsToDelete
                             Product = Await wcObject.Product.Update(Product.id, Product)
 
-                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143797453) & DeleteValue("COD_ITM") & CallerVerifier.GetString2(-1142888776), LogView, Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143797453) & DeleteValue("COD_ITM") & CallerVerifier.GetString2(-1142888776), ResultGridView, Nothing, String.Empty, False)
                         End If
                     End If
                 Next
@@ -674,12 +674,12 @@ Partial Public NotInheritable Class ProductSyncForm
             End If
 
             GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144061025), 5000)
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144061025), LogView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144061025), ResultGridView, Nothing, String.Empty, False)
 
         Catch ex As Exception
             ' Any exception ends the run at the step where it was thrown. Deletions and uploads
             ' already made are not undone.
-            GridHelper.AddTimestampedLogRow(ex.Message.ToString, LogView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString, ResultGridView, Nothing, String.Empty, False)
         Finally
             ' Finally also runs on every early Exit Sub above, including the guard checks, so the
             ' label ends hidden and set to "Stopped" after any exit.

@@ -69,7 +69,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Finally
             ' Translation runs even after a failed load, so captions set above are also
             ' translated.
-            TranslationModule.TranslateForm(Me, barnavmenu, Nothing)
+            TranslationModule.TranslateForm(Me, BarManager1, Nothing)
             Me.Cursor = Cursors.Arrow
         End Try
     End Sub

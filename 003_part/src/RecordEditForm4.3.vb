@@ -6,13 +6,13 @@ Partial Public NotInheritable Class RecordEditForm4
 
     Private Sub CopyEditValues(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            GetNameEdit().EditValue = GetFilterNameEdit().EditValue
-            GetNotesEdit().EditValue = GetNotesSourceEdit().EditValue
-            GetAmountEdit().EditValue = GetToDateEdit().EditValue
-            GetCodeEdit().EditValue = GetFilterValueEdit().EditValue
-            GetReferenceEdit().EditValue = GetReferenceSourceEdit().EditValue
+            NameEdit.EditValue = FilterNameEdit.EditValue
+            NotesEdit.EditValue = GetNotesSourceEdit().EditValue
+            AmountEdit.EditValue = ToDateEdit.EditValue
+            CodeEdit.EditValue = FilterValueEdit.EditValue
+            ReferenceEdit.EditValue = GetReferenceSourceEdit().EditValue
             GetExtraEdit().EditValue = GetExtraSourceEdit().EditValue
-            GetQuantityEdit().EditValue = GetMinAmountEdit().EditValue
+            QuantityEdit.EditValue = MinAmountEdit.EditValue
             ' Save runs only after every copy above, so the saved record already holds the copied
             ' values. If any copy throws, nothing is saved.
             Save(Nothing, Nothing)
@@ -39,10 +39,10 @@ Partial Public NotInheritable Class RecordEditForm4
                 ' The next number is one above the value the query returns for the selected
                 ' parent, so 41 gives 42. The query times out after 30 seconds.
                 Dim int As Long = DataAccess.QueryLongOnConnection(CStr(CallerVerifier.GetString2(-1144495201) & GetParentIdEdit().EditValue), DataAccess.Connection, 30)
-                GetExportPathEdit().EditValue = int + 1
+                ExportPathEdit.EditValue = int + 1
             Else
                 ' Without a valid parent the sequence falls back to 0.
-                GetExportPathEdit().EditValue = 0
+                ExportPathEdit.EditValue = 0
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class RecordEditForm4
     End Sub
 
     Private Sub CopyTextToClipboard(sender As Object, e As EventArgs)
-        Clipboard.SetText(GetResetEdit().Text)
+        Clipboard.SetText(ResetEdit.Text)
         GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143385732)), 5000)
     End Sub
 
@@ -61,13 +61,13 @@ Partial Public NotInheritable Class RecordEditForm4
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144822349)) Then
                 Dim int As String
                 ' An empty lookup is passed on as -1.
-                If GetSecondLookUp().EditValue Is DBNull.Value Then
+                If SecondLookUp.EditValue Is DBNull.Value Then
                     int = -1
                 Else
-                    int = CStr(GetSecondLookUp().EditValue)
+                    int = CStr(SecondLookUp.EditValue)
                 End If
                 Dim form_page As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), String.Empty, int, True, True, True,
-                    GetSecondLookUp(), Nothing)
+                    SecondLookUp, Nothing)
                 ' Owning the form lets ActivateOwnedForm find it later. Owned forms also minimize
                 ' and close with this window.
                 Me.AddOwnedForm(form_page)
@@ -81,13 +81,13 @@ Partial Public NotInheritable Class RecordEditForm4
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144822349)) Then
                 Dim int As String
-                If GetFirstLookUp().EditValue Is DBNull.Value Then
+                If FirstLookUp.EditValue Is DBNull.Value Then
                     int = -1
                 Else
-                    int = CStr(GetFirstLookUp().EditValue)
+                    int = CStr(FirstLookUp.EditValue)
                 End If
                 Dim form_page As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), String.Empty, int, True, True, True,
-                    GetFirstLookUp(), Nothing)
+                    FirstLookUp, Nothing)
                 Me.AddOwnedForm(form_page)
                 form_page.Show()
             End If
@@ -99,13 +99,13 @@ Partial Public NotInheritable Class RecordEditForm4
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144891862)) Then
                 Dim int As String
-                If GetThirdLookUp().EditValue Is DBNull.Value Then
+                If ThirdLookUp.EditValue Is DBNull.Value Then
                     int = -1
                 Else
-                    int = CStr(GetThirdLookUp().EditValue)
+                    int = CStr(ThirdLookUp.EditValue)
                 End If
                 Dim form_page As New CodeGridForm(CallerVerifier.GetString2(-1144124964), String.Empty, int, True, True, True,
-                    GetThirdLookUp(), Nothing)
+                    ThirdLookUp, Nothing)
                 Me.AddOwnedForm(form_page)
                 form_page.Show()
             End If
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class RecordEditForm4
 
     Private Sub OnCaptionShortcut(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F10 And e.Alt And e.Shift Then
-            GetExportButtonItem().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143385838))
+            ExportButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143385838))
             ' This flag is passed as the second argument to both report calls.
             _captionOverridden = True
         End If

@@ -20,8 +20,8 @@ Partial Public NotInheritable Class RecordEditorForm15
       ' Failing the second check for feature 93 only hides the apply and close bar items; the form
       ' stays usable.
       If Not MainMenuHelper.IsFeatureAllowed(93, CallerVerifier.GetString2(-1144247524)) Then
-        GetApplyItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        GetCloseItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        ApplyItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        CloseItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
       End If
       ServiceRegistry.SetSlot77(Me)
 
@@ -145,11 +145,11 @@ Partial Public NotInheritable Class RecordEditorForm15
             StartTimeEdit().Time = Now
           End If
           If Not sqlReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
-            GetEndDateEdit().DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
-            GetEndTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
+            EndDateEdit.DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
+            EndTimeEdit.Time = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
           Else
-            GetEndDateEdit().DateTime = Now
-            GetEndTimeEdit().Time = Now
+            EndDateEdit.DateTime = Now
+            EndTimeEdit.Time = Now
           End If
         Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
         sqlReader.Close() : sqlReader = Nothing
@@ -189,11 +189,11 @@ Partial Public NotInheritable Class RecordEditorForm15
             StartTimeEdit().Time = Now
           End If
           If Not oleReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
-            GetEndDateEdit().DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
-            GetEndTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
+            EndDateEdit.DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
+            EndTimeEdit.Time = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
           Else
-            GetEndDateEdit().DateTime = Now
-            GetEndTimeEdit().Time = Now
+            EndDateEdit.DateTime = Now
+            EndTimeEdit.Time = Now
           End If
         Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
         oleReader.Close() : oleReader = Nothing
@@ -202,9 +202,9 @@ Partial Public NotInheritable Class RecordEditorForm15
       ' These counts come from DataAccess2 whichever branch loaded the record. The caption uses
       ' the same format string as the window title.
       PrintButtonItem().Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144000099)), DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143769599) & CStr(_recordId) & CallerVerifier.GetString2(-1144100262)))
-      GetResetItem().Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144849797)), DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143769127) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262)))
+      ResetItem.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144849797)), DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143769127) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262)))
     Catch ex As Exception : GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
-    Finally : UpdateBarCaptions() : GetRecentMenuItem().ClearLinks() : TranslationModule.TranslateForm(Me, MainBarManager(), Nothing) : End Try
+    Finally : UpdateBarCaptions() : RecentMenuItem.ClearLinks() : TranslationModule.TranslateForm(Me, ToolbarManager(), Nothing) : End Try
   End Sub
 
   ''' <summary>
@@ -217,13 +217,13 @@ Partial Public NotInheritable Class RecordEditorForm15
       Dim cnt As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143769200) & _recordId.ToString())
       ' The help item is shown, with the count in its caption, only when the count is above zero;
       ' zero or less hides it.
-      If cnt > 0 Then GetHelpItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always : GetHelpItem().Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143772153)), cnt) Else GetHelpItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+      If cnt > 0 Then HelpItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always : HelpItem.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143772153)), cnt) Else HelpItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
       ' A PendingCount of zero hides the cancel item; any other value, negative too, shows it with
       ' a fixed caption that does not include the count.
       If PendingCount = 0 Then
-        GetCancelItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        CancelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
       Else
-        GetCancelItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always : GetCancelItem().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144329586)) & CallerVerifier.GetString2(-1144841590)
+        CancelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always : CancelItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144329586)) & CallerVerifier.GetString2(-1144841590)
       End If
     Catch ex As Exception : GridHelper.ShowTimedAlert(ex.Message.ToString, 10000) : End Try
   End Sub

@@ -104,10 +104,10 @@ Partial Public NotInheritable Class RecordEditorForm15
                     While reader.Read()
                         ' Blank group names are skipped so no caption-less submenu is created.
                         If reader(0).ToString.Trim.Length > 0 Then
-                            subItem = New BarSubItem(Me.MainBarManager, reader(0).ToString.ToUpper)
+                            subItem = New BarSubItem(Me.ToolbarManager, reader(0).ToString.ToUpper)
                             subItem.Name = CallerVerifier.GetString2(-1144194661) & reader(0).ToString.ToUpper
-                            Me.MainBarManager.Items.Add(subItem)
-                            Me.GetRecentMenuItem.ItemLinks.Add(subItem)
+                            Me.ToolbarManager.Items.Add(subItem)
+                            Me.RecentMenuItem.ItemLinks.Add(subItem)
                             subItem.PaintStyle = BarItemPaintStyle.CaptionGlyph
                             subItem.Glyph = ImageResources.BitmapResource079
                             subItem.Tag = reader(0).ToString.ToUpper
@@ -123,16 +123,16 @@ Partial Public NotInheritable Class RecordEditorForm15
                 reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                 If reader.HasRows Then
                     While reader.Read()
-                        buttonItem = New BarButtonItem(Me.MainBarManager, CStr(CallerVerifier.GetString2(-1144194814) & reader(0)))
-                        Me.MainBarManager.Items.Add(buttonItem)
+                        buttonItem = New BarButtonItem(Me.ToolbarManager, CStr(CallerVerifier.GetString2(-1144194814) & reader(0)))
+                        Me.ToolbarManager.Items.Add(buttonItem)
                         Dim parentItem As BarSubItem
                         If reader(2).ToString.Length = 0 Then
-                            parentItem = Me.GetRecentMenuItem
+                            parentItem = Me.RecentMenuItem
                         Else
                             ' The group name must match a submenu created by the first pass, which
                             ' stored its name with the same prefix and in upper case, so the
                             ' ToUpper here is required for the lookup to succeed.
-                            parentItem = CType(Me.MainBarManager.Items(CallerVerifier.GetString2(-1144194661) & reader(2).ToString.ToUpper), BarSubItem)
+                            parentItem = CType(Me.ToolbarManager.Items(CallerVerifier.GetString2(-1144194661) & reader(2).ToString.ToUpper), BarSubItem)
                         End If
                         parentItem.ItemLinks.Add(buttonItem)
                         buttonItem.PaintStyle = BarItemPaintStyle.CaptionGlyph
@@ -149,10 +149,10 @@ Partial Public NotInheritable Class RecordEditorForm15
                 If oleReader.HasRows Then
                     While oleReader.Read()
                         If oleReader(0).ToString.Trim.Length > 0 Then
-                            oleSubItem = New BarSubItem(Me.MainBarManager, oleReader(0).ToString.ToUpper)
+                            oleSubItem = New BarSubItem(Me.ToolbarManager, oleReader(0).ToString.ToUpper)
                             oleSubItem.Name = CallerVerifier.GetString2(-1144194661) & oleReader(0).ToString.ToUpper
-                            Me.MainBarManager.Items.Add(oleSubItem)
-                            Me.GetRecentMenuItem.ItemLinks.Add(oleSubItem)
+                            Me.ToolbarManager.Items.Add(oleSubItem)
+                            Me.RecentMenuItem.ItemLinks.Add(oleSubItem)
                             oleSubItem.PaintStyle = BarItemPaintStyle.CaptionGlyph
                             oleSubItem.Glyph = ImageResources.BitmapResource079
                             oleSubItem.Tag = oleReader(0).ToString.ToUpper
@@ -165,13 +165,13 @@ Partial Public NotInheritable Class RecordEditorForm15
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If oleReader.HasRows Then
                     While oleReader.Read()
-                        oleButtonItem = New BarButtonItem(Me.MainBarManager, CStr(CallerVerifier.GetString2(-1144194814) & oleReader(0)))
-                        Me.MainBarManager.Items.Add(oleButtonItem)
+                        oleButtonItem = New BarButtonItem(Me.ToolbarManager, CStr(CallerVerifier.GetString2(-1144194814) & oleReader(0)))
+                        Me.ToolbarManager.Items.Add(oleButtonItem)
                         Dim oleParentItem As BarSubItem
                         If oleReader(2).ToString.Length = 0 Then
-                            oleParentItem = Me.GetRecentMenuItem
+                            oleParentItem = Me.RecentMenuItem
                         Else
-                            oleParentItem = CType(Me.MainBarManager.Items(CallerVerifier.GetString2(-1144194661) & oleReader(2).ToString.ToUpper), BarSubItem)
+                            oleParentItem = CType(Me.ToolbarManager.Items(CallerVerifier.GetString2(-1144194661) & oleReader(2).ToString.ToUpper), BarSubItem)
                         End If
                         oleParentItem.ItemLinks.Add(oleButtonItem)
                         oleButtonItem.PaintStyle = BarItemPaintStyle.CaptionGlyph
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class RecordEditorForm15
     Private Sub OnSelectedIdChanged(sender As Object, e As EventArgs)
         ' The menu is built once, when the root has no visible links yet, so reselecting the
         ' record does not add a second set of items.
-        If _recordId > 0 And AppHelper.HasNoVisibleLinks(Me.GetRecentMenuItem) Then LoadMenuItems()
+        If _recordId > 0 And AppHelper.HasNoVisibleLinks(Me.RecentMenuItem) Then LoadMenuItems()
     End Sub
 
     Private Sub LaunchMenuItemProcess(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -92,7 +92,7 @@ Partial Public NotInheritable Class RecordEditorForm15
                         Else
                             parentValue = CallerVerifier.GetString2(-1144224437)
                         End If
-                        sql = CallerVerifier.GetString2(-1143767483) & _pendingCount.ToString() & CallerVerifier.GetString2(-1144066343) & _matchCount.ToString() & CallerVerifier.GetString2(-1144066343) & OwnerLookUp().EditValue & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ownerCode) & CallerVerifier.GetString2(-1144016215) & nextNumber.ToString() & CallerVerifier.GetString2(-1144279618) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(GetDateEdit().Text)) & CallerVerifier.GetString2(-1144279628) & AppHelper.EscapeQuotes(GetStartTimeEdit().Text) & CallerVerifier.GetString2(-1144016215) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(firstSetting) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondSetting) & CallerVerifier.GetString2(-1144016215) & IIf(defaultId = 0, CallerVerifier.GetString2(-1144224437), defaultId.ToString()) & CallerVerifier.GetString2(-1144066343) & GetTypeLookUp().EditValue & CallerVerifier.GetString2(-1144066343) & parentValue & CallerVerifier.GetString2(-1144100262)
+                        sql = CallerVerifier.GetString2(-1143767483) & _pendingCount.ToString() & CallerVerifier.GetString2(-1144066343) & _matchCount.ToString() & CallerVerifier.GetString2(-1144066343) & OwnerLookUp().EditValue & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ownerCode) & CallerVerifier.GetString2(-1144016215) & nextNumber.ToString() & CallerVerifier.GetString2(-1144279618) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(GetDateEdit().Text)) & CallerVerifier.GetString2(-1144279628) & AppHelper.EscapeQuotes(StartTimeEdit.Text) & CallerVerifier.GetString2(-1144016215) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(firstSetting) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondSetting) & CallerVerifier.GetString2(-1144016215) & IIf(defaultId = 0, CallerVerifier.GetString2(-1144224437), defaultId.ToString()) & CallerVerifier.GetString2(-1144066343) & TypeLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & parentValue & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = sql
                         command.ExecuteScalar()
                         command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -142,14 +142,14 @@ Partial Public NotInheritable Class RecordEditorForm15
                         sql = CallerVerifier.GetString2(-1144509510) & _loadCount.ToString() & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = sql
                         command.ExecuteNonQuery()
-                        If GetEnableCheck().Checked Then
+                        If EnableCheck.Checked Then
                             sql = CallerVerifier.GetString2(-1143783222) & CStr(_loadCount) & CallerVerifier.GetString2(-1143769080) & CStr(_recordId)
                             command.CommandText = sql
                             command.ExecuteNonQuery()
                         End If
                         transaction.Commit()
                         GridHelper.ShowWarningNotice(String.Empty)
-                        If GetEnableCheck().Checked Then
+                        If EnableCheck.Checked Then
                             GridHelper.RefreshSearchLookUpValue(CustomerSearchLookUp())
                             CustomerSearchLookUp().EditValue = _loadCount
                             If Not GridHelper.ValidateSearchLookUpEdit(ItemSearchLookUp(), String.Empty, False, False) Then
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class RecordEditorForm15
                             End If
                             If needsSave Then SaveRecord(False)
                         End If
-                        If GetShowDetailsCheck().Checked Then FormLauncher.OpenGridDetail(Me, _loadCount, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
+                        If ShowDetailsCheck.Checked Then FormLauncher.OpenGridDetail(Me, _loadCount, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
                     Catch ex As Exception
                         transaction.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class RecordEditorForm15
                         sql = CallerVerifier.GetString2(-1143783264) & accountId.ToString() & CallerVerifier.GetString2(-1144100262)
                         oleCommand.CommandText = sql
                         defaultId = CInt(oleCommand.ExecuteScalar())
-                        sql = CallerVerifier.GetString2(-1143767483) & _pendingCount.ToString() & CallerVerifier.GetString2(-1144066343) & _matchCount.ToString() & CallerVerifier.GetString2(-1144066343) & OwnerLookUp().EditValue & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ownerCode) & CallerVerifier.GetString2(-1144016215) & nextNumber.ToString() & CallerVerifier.GetString2(-1144275105) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(GetDateEdit().Text)) & CallerVerifier.GetString2(-1144349246) & AppHelper.EscapeQuotes(GetStartTimeEdit().Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(firstSetting) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondSetting) & CallerVerifier.GetString2(-1144016215) & IIf(defaultId = 0, CallerVerifier.GetString2(-1144224437), defaultId.ToString()) & CallerVerifier.GetString2(-1144066343) & GetTypeLookUp().EditValue & CallerVerifier.GetString2(-1144066343) & ParentLookUp().EditValue & CallerVerifier.GetString2(-1144100262)
+                        sql = CallerVerifier.GetString2(-1143767483) & _pendingCount.ToString() & CallerVerifier.GetString2(-1144066343) & _matchCount.ToString() & CallerVerifier.GetString2(-1144066343) & OwnerLookUp().EditValue & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ownerCode) & CallerVerifier.GetString2(-1144016215) & nextNumber.ToString() & CallerVerifier.GetString2(-1144275105) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(GetDateEdit().Text)) & CallerVerifier.GetString2(-1144349246) & AppHelper.EscapeQuotes(StartTimeEdit.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(firstSetting) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondSetting) & CallerVerifier.GetString2(-1144016215) & IIf(defaultId = 0, CallerVerifier.GetString2(-1144224437), defaultId.ToString()) & CallerVerifier.GetString2(-1144066343) & TypeLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & ParentLookUp().EditValue & CallerVerifier.GetString2(-1144100262)
                         oleCommand.CommandText = sql
                         oleCommand.ExecuteScalar()
                         oleCommand.CommandText = CallerVerifier.GetString2(-1144349263)
@@ -246,14 +246,14 @@ Partial Public NotInheritable Class RecordEditorForm15
                         sql = CallerVerifier.GetString2(-1144298284) & _loadCount.ToString() & CallerVerifier.GetString2(-1144100262)
                         oleCommand.CommandText = sql
                         oleCommand.ExecuteNonQuery()
-                        If GetEnableCheck().Checked Then
+                        If EnableCheck.Checked Then
                             sql = CallerVerifier.GetString2(-1143783222) & CStr(_loadCount) & CallerVerifier.GetString2(-1143769080) & CStr(_recordId)
                             oleCommand.CommandText = sql
                             oleCommand.ExecuteNonQuery()
                         End If
                         oleTransaction.Commit()
                         GridHelper.ShowWarningNotice(String.Empty)
-                        If GetEnableCheck().Checked Then
+                        If EnableCheck.Checked Then
                             GridHelper.RefreshSearchLookUpValue(CustomerSearchLookUp())
                             CustomerSearchLookUp().EditValue = _loadCount
                             If Not GridHelper.ValidateSearchLookUpEdit(ItemSearchLookUp(), String.Empty, False, False) Then
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class RecordEditorForm15
                             End If
                             If needsSave Then SaveRecord(False)
                         End If
-                        If GetShowDetailsCheck().Checked Then FormLauncher.OpenGridDetail(Me, _loadCount, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
+                        If ShowDetailsCheck.Checked Then FormLauncher.OpenGridDetail(Me, _loadCount, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
                     Catch ex As Exception
                         oleTransaction.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)

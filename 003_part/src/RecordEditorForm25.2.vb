@@ -79,7 +79,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             _gridRows.Clear()
             ' The detail query is rebuilt from the current _recordId each time, and the grid's
             ' data source is replaced rather than merged.
-            _parentTable = CallerVerifier.GetString2(-1142122144) & _detailTableName
+            _parentTable = CallerVerifier.GetString2(-1142122144) & detailTableName
             _groupField = CallerVerifier.GetString2(-1142122227) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262)
             _detailSql = DataAccess.JoinNonEmpty(_parentTable, _groupField, String.Empty)
             GridHost.DataSource = DataAccess2.FillDataTable(_detailSql, CallerVerifier.GetString2(-1144099859))
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             _keyField = CallerVerifier.GetString2(-1144101327)
             _formControls = GridHelper.CollectFormControls(Me, _currentRecord)
             ServiceRegistry.SetSlot11(Me)
-            _detailSchema = DataAccess2.GetTableSchema(_detailTableName)
+            _detailSchema = DataAccess2.GetTableSchema(detailTableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144824569), CallerVerifier.GetString2(-1144835434), _detailSchema)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010669), CallerVerifier.GetString2(-1144026164), _detailSchema)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144223682), CallerVerifier.GetString2(-1144223720), _detailSchema)
