@@ -113,7 +113,7 @@ Public NotInheritable Class SoapDataClient
                 If (Not rs Is Nothing) Then DirectCast(rs, IDisposable).Dispose()
             End Try
 
-            Dim response As WebResponse = req.response
+            Dim response As WebResponse = req.GetResponse()
 
             Try
                 Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
