@@ -4,35 +4,24 @@ Imports Newtonsoft.Json
 Partial Public NotInheritable Class PaymentSettingsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents ClientId As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents timeEndViva As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents accessToken As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BtnVivaAuthenticate As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtEndpointMerchant As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BtnSelectVivaClientId As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CustomerNexi As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents hmeromhniaptwmatos As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TokenAccessNexi As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BtnNexiAuth As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TokenRefreshNexi As DevExpress.XtraEditors.TextEdit
     Friend WithEvents UPasswordNexi As DevExpress.XtraEditors.GroupControl
     Friend WithEvents BtnOpenSectionSix As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BtnClearNexiCredentials As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtUsernameNexi As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl29 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtPasswordNexi As DevExpress.XtraEditors.TextEdit
     Friend WithEvents BtnResetNexiDefaults As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtnexiEndpoint As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cboVersion As DevExpress.XtraEditors.ComboBoxEdit
 
     Private Sub PaymentSettingsForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
@@ -83,7 +72,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Security"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs on every path, including after Close and Exit Sub in the checks above.
-            TranslationModule.TranslateForm(Me, Me.BarManager1, Nothing)
+            TranslationModule.TranslateForm(Me, Me.BarManager, Nothing)
         End Try
     End Sub
 
@@ -93,8 +82,8 @@ Partial Public NotInheritable Class PaymentSettingsForm
     ''' </summary>
     Private Sub FillVersionItems()
         Try
-            cboVersion.Properties.Items.Add("Nexi (N)")
-            cboVersion.Properties.Items.Add("Nexi (NS)")
+            ComboBoxEdit1.Properties.Items.Add("Nexi (N)")
+            ComboBoxEdit1.Properties.Items.Add("Nexi (NS)")
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Combobox Description Error! " & ex.Message.ToString(), 10000)
         End Try
@@ -126,54 +115,54 @@ Partial Public NotInheritable Class PaymentSettingsForm
         Try
             ' If the text does not parse, the next line throws and the catch below shows an alert.
             ' Fields filled before the failure keep their new values.
-            Dim settings = JsonConvert.DeserializeObject(Of PaymentGateway2.PosConfig)(Me.txtSettings.Text, ApiClient.JsonSettings)
+            Dim settings = JsonConvert.DeserializeObject(Of PaymentGateway2.PosConfig)(Me.MemoEdit1.Text, ApiClient.JsonSettings)
             ' Settings is published before any field is filled, so it holds the parsed
             ' configuration even when a later assignment throws.
             PaymentGateway2.Settings = settings
-            Me.TxtAspId.Text = settings.ASP_UUID
-            Me.TxtAspToken.Text = settings.ASP_APIToken
-            Me.TxtAspEndpoint.Text = settings.ASP_EndPoint
-            Me.TxtCarrier.Text = settings.ASP_Carriers
+            Me.TextEdit4.Text = settings.ASP_UUID
+            Me.TextEdit3.Text = settings.ASP_APIToken
+            Me.TextEdit2.Text = settings.ASP_EndPoint
+            Me.TextEdit1.Text = settings.ASP_Carriers
 
             ' Mellon's version is written to the same combo whose items are the Nexi entries.
             If Not settings.Mellon Is Nothing Then
                 '' Mellon
-                Me.txtAnteipairos.Text = settings.Mellon.POS_Endpoint
-                Me.cboVersion.Text = settings.Mellon.Version
+                Me.TextEdit11.Text = settings.Mellon.POS_Endpoint
+                Me.ComboBoxEdit1.Text = settings.Mellon.Version
 
-                Me.UsernameCustomerEpay.Text = settings.Mellon.POS_UsernameCustomer
-                Me.PasswordCustomerEpay.Text = settings.Mellon.POS_PasswordCustomer
-                Me.TimeOutMellon.Value = settings.Mellon.POS_Timeout
-                Me.TokenAccessCustomerEpay.Text = settings.Mellon.POS_TokenAccessCustomer
-                Me.TokenRefreshCustomerEpay.Text = settings.Mellon.POS_TokenRefreshCustomer
-                Me.timeEnd.Text = settings.Mellon.POS_TokenAccessCustomerTime
-                Me.timeEnd1.Text = settings.Mellon.POS_TokenRefreshCustomerTime
+                Me.TextEdit9.Text = settings.Mellon.POS_UsernameCustomer
+                Me.TextEdit10.Text = settings.Mellon.POS_PasswordCustomer
+                Me.SpinEdit1.Value = settings.Mellon.POS_Timeout
+                Me.TextEdit6.Text = settings.Mellon.POS_TokenAccessCustomer
+                Me.TextEdit8.Text = settings.Mellon.POS_TokenRefreshCustomer
+                Me.TextEdit5.Text = settings.Mellon.POS_TokenAccessCustomerTime
+                Me.TextEdit7.Text = settings.Mellon.POS_TokenRefreshCustomerTime
 
             End If
 
             '' Nexi
             If Not settings.Nexi Is Nothing Then
-                Me.TxtnexiEndpoint.Text = settings.Nexi.POS_Endpoint
-                Me.txtUsernameNexi.Text = settings.Nexi.POS_UsernameCustomer
-                Me.txtPasswordNexi.Text = settings.Nexi.POS_PasswordCustomer
-                Me._tenthTabSpin1.Value = settings.Nexi.POS_Timeout
-                Me.TokenAccessNexi.Text = settings.Nexi.POS_TokenAccessCustomer
-                Me.TokenRefreshNexi.Text = settings.Nexi.POS_TokenRefreshCustomer
-                Me.hmeromhniaptwmatos.Text = settings.Nexi.POS_TokenAccessCustomerTime
-                Me._ninthTabTextBox3.Text = settings.Nexi.POS_TokenRefreshCustomerTime
+                Me.TextEdit45.Text = settings.Nexi.POS_Endpoint
+                Me.TextEdit43.Text = settings.Nexi.POS_UsernameCustomer
+                Me.TextEdit44.Text = settings.Nexi.POS_PasswordCustomer
+                Me.SpinEdit4.Value = settings.Nexi.POS_Timeout
+                Me.TextEdit26.Text = settings.Nexi.POS_TokenAccessCustomer
+                Me.TextEdit42.Text = settings.Nexi.POS_TokenRefreshCustomer
+                Me.TextEdit40.Text = settings.Nexi.POS_TokenAccessCustomerTime
+                Me.TextEdit41.Text = settings.Nexi.POS_TokenRefreshCustomerTime
 
             End If
 
             '' Epay
             If Not settings.EPay Is Nothing Then
-                Me.txtAnteipairos2.Text = settings.EPay.POS_Endpoint
-                Me.txtusername2.Text = settings.EPay.POS_UsernameCustomer
-                Me.PasswordEpay.Text = settings.EPay.POS_PasswordCustomer
-                Me.TimeOutEpay.Value = settings.EPay.POS_Timeout
-                Me.TokenAccessEpay.Text = settings.EPay.POS_TokenAccessCustomer
-                Me.TokenRefreshEpay.Text = settings.EPay.POS_TokenRefreshCustomer
-                Me.labTime1.Text = settings.EPay.POS_TokenAccessCustomerTime
-                Me.labTime2.Text = settings.EPay.POS_TokenRefreshCustomerTime
+                Me.TextEdit18.Text = settings.EPay.POS_Endpoint
+                Me.TextEdit16.Text = settings.EPay.POS_UsernameCustomer
+                Me.TextEdit34.Text = settings.EPay.POS_PasswordCustomer
+                Me.SpinEdit2.Value = settings.EPay.POS_Timeout
+                Me.TextEdit13.Text = settings.EPay.POS_TokenAccessCustomer
+                Me.TextEdit15.Text = settings.EPay.POS_TokenRefreshCustomer
+                Me.TextEdit12.Text = settings.EPay.POS_TokenAccessCustomerTime
+                Me.TextEdit14.Text = settings.EPay.POS_TokenRefreshCustomerTime
             End If
 
 
@@ -181,13 +170,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
             If Not settings.Viva Is Nothing Then
                 ' Viva has two endpoints, and the second goes to the merchant field. It uses a
                 ' client id and secret with a single access token and no refresh token.
-                Me._seventhTabTextBox3.Text = settings.Viva.POS_Endpoint
-                Me.TxtEndpointMerchant.Text = settings.Viva.POS_Endpoint2
-                Me.ClientId.Text = settings.Viva.POS_ClientId
-                Me._seventhTabTextBox2.Text = settings.Viva.POS_ClientSecret
-                Me._seventhTabSpin1.Value = settings.Viva.POS_Timeout
-                Me.accessToken.Text = settings.Viva.POS_AccessToken
-                Me.timeEndViva.Text = settings.Viva.POS_AccessTokenTime
+                Me.TextEdit39.Text = settings.Viva.POS_Endpoint
+                Me.TextEdit36.Text = settings.Viva.POS_Endpoint2
+                Me.TextEdit37.Text = settings.Viva.POS_ClientId
+                Me.TextEdit38.Text = settings.Viva.POS_ClientSecret
+                Me.SpinEdit3.Value = settings.Viva.POS_Timeout
+                Me.TextEdit20.Text = settings.Viva.POS_AccessToken
+                Me.TextEdit35.Text = settings.Viva.POS_AccessTokenTime
             End If
 
 

@@ -26,14 +26,14 @@ Partial Public NotInheritable Class PaymentSettingsForm
 
             config.Mellon = New PaymentGateway2.PosSettings
             config.Mellon.POS_Endpoint = Me.TextEdit11.Text
-            config.Mellon.Version = Me.MellonVersionEdit.Text
-            config.Mellon.POS_UsernameCustomer = Me.MellonUserNameEdit.Text
+            config.Mellon.Version = Me.ComboBoxEdit1.Text
+            config.Mellon.POS_UsernameCustomer = Me.TextEdit9.Text
             config.Mellon.POS_PasswordCustomer = Me.TextEdit10.Text
             ' Convert.ToInt32 on a Decimal rounds half to even (2.5 gives 2, 3.5 gives 4). A value
             ' beyond Int32 throws, the outer Catch shows the alert and SettingsJsonEdit keeps its
             ' previous text.
             config.Mellon.POS_Timeout = Convert.ToInt32(Me.SpinEdit1.Value)
-            config.Mellon.POS_TokenAccessCustomer = Me.MellonAccessTokenEdit.Text
+            config.Mellon.POS_TokenAccessCustomer = Me.TextEdit6.Text
             config.Mellon.POS_TokenRefreshCustomer = Me.TextEdit8.Text
             If Not config.Mellon Is Nothing Then
                 Try
@@ -44,12 +44,12 @@ Partial Public NotInheritable Class PaymentSettingsForm
             End If
 
             config.Nexi = New PaymentGateway2.PosSettings
-            config.Nexi.POS_Endpoint = Me.NexiEndpointEdit.Text
-            config.Nexi.POS_UsernameCustomer = Me.NexiUserNameEdit.Text
-            config.Nexi.POS_PasswordCustomer = Me.NexiPasswordEdit.Text
-            config.Nexi.POS_Timeout = Convert.ToInt32(Me.NexiTimeoutEdit.Value)
-            config.Nexi.POS_TokenAccessCustomer = Me.NexiAccessTokenEdit.Text
-            config.Nexi.POS_TokenRefreshCustomer = Me.NexiRefreshTokenEdit.Text
+            config.Nexi.POS_Endpoint = Me.TextEdit45.Text
+            config.Nexi.POS_UsernameCustomer = Me.TextEdit43.Text
+            config.Nexi.POS_PasswordCustomer = Me.TextEdit44.Text
+            config.Nexi.POS_Timeout = Convert.ToInt32(Me.SpinEdit4.Value)
+            config.Nexi.POS_TokenAccessCustomer = Me.TextEdit26.Text
+            config.Nexi.POS_TokenRefreshCustomer = Me.TextEdit42.Text
             If Not config.Nexi Is Nothing Then
                 Try
                     config.Nexi.POS_TokenRefreshCustomerTime = PaymentGateway2.CachedConfig.Nexi.POS_TokenRefreshCustomerTime
@@ -60,8 +60,8 @@ Partial Public NotInheritable Class PaymentSettingsForm
 
             config.EPay = New PaymentGateway2.PosSettings
             config.EPay.POS_Endpoint = Me.TextEdit18.Text
-            config.EPay.POS_UsernameCustomer = Me.EPayUserNameEdit.Text
-            config.EPay.POS_PasswordCustomer = Me.EPayPasswordEdit.Text
+            config.EPay.POS_UsernameCustomer = Me.TextEdit16.Text
+            config.EPay.POS_PasswordCustomer = Me.TextEdit34.Text
             config.EPay.POS_Timeout = Convert.ToInt32(Me.SpinEdit2.Value)
             config.EPay.POS_TokenAccessCustomer = Me.TextEdit13.Text
             config.EPay.POS_TokenRefreshCustomer = Me.TextEdit15.Text
@@ -75,12 +75,12 @@ Partial Public NotInheritable Class PaymentSettingsForm
             End If
 
             config.Viva = New PaymentGateway2.GatewayConfig
-            config.Viva.POS_Endpoint = Me.VivaEndpointEdit.Text
-            config.Viva.POS_Endpoint2 = Me.VivaEndpoint2Edit.Text
-            config.Viva.POS_ClientId = Me.VivaClientIdEdit.Text
-            config.Viva.POS_ClientSecret = Me.VivaClientSecretEdit.Text
-            config.Viva.POS_Timeout = Convert.ToInt32(Me.VivaTimeoutEdit.Value)
-            config.Viva.POS_AccessToken = Me.VivaAccessTokenEdit.Text
+            config.Viva.POS_Endpoint = Me.TextEdit39.Text
+            config.Viva.POS_Endpoint2 = Me.TextEdit36.Text
+            config.Viva.POS_ClientId = Me.TextEdit37.Text
+            config.Viva.POS_ClientSecret = Me.TextEdit38.Text
+            config.Viva.POS_Timeout = Convert.ToInt32(Me.SpinEdit3.Value)
+            config.Viva.POS_AccessToken = Me.TextEdit20.Text
             If Not config.Viva Is Nothing Then
                 Try
                     config.Viva.POS_AccessTokenTime = PaymentGateway2.CachedConfig.Viva.POS_AccessTokenTime
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
 
             ' Only this line writes SettingsJsonEdit, so any failure above leaves the old JSON in
             ' place.
-            Me.SettingsJsonEdit.Text = JsonConvert.SerializeObject(config)
+            Me.MemoEdit1.Text = JsonConvert.SerializeObject(config)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("ΑΠΟΤΥΧΙΑ ΠΡΟΕΤΟΙΜΑΣΙΑΣ ΔΕΔΟΜΕΝΩΝ..." + ex.Message.ToString, 10000)
         End Try
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
     End Sub
     Private Sub OnResetMellonDefaults(sender As Object, e As EventArgs)
         Me.TextEdit11.Text = "https://live.andromeda.in.gr:443/v8/api/PaymentRequest"
-        Me.MellonUserNameEdit.Text = "mellonuser"
+        Me.TextEdit9.Text = "mellonuser"
         Me.TextEdit10.Text = "<MELLON_PASSWORD>"
     End Sub
     ''' <summary>
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
     ''' </summary>
     Private Sub OnShowReportDialog(sender As Object, e As EventArgs)
         Try
-            Me.MellonUserNameEdit.Text = "posuser"
+            Me.TextEdit9.Text = "posuser"
             Me.TextEdit10.Text = "<POS_PASSWORD>"
             Dim rows As List(Of PaymentGateway2.GridRow) = New List(Of PaymentGateway2.GridRow)
             ' Each row pairs a display label with the config path it describes.
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
                 ' A DBNull or non-numeric ECR value fails the Integer conversion and goes to the
                 ' Catch below, leaving TextEdit11 unchanged.
                 Me.TextEdit11.Text = GetLabelForCode(FormLauncher.CurrentRow("ECR"))
-                Me.MellonUserNameEdit.Text = "posuser"
+                Me.TextEdit9.Text = "posuser"
                 Me.TextEdit10.Text = "<POS_PASSWORD>"
             End If
         Catch ex As Exception
@@ -181,13 +181,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
     End Sub
     Private Sub OnResetEPayDefaults(sender As Object, e As EventArgs)
         Me.TextEdit18.Text = "https://deltamellon.asdpos.gr/api/V1"
-        Me.EPayUserNameEdit.Text = "epayuser"
-        Me.EPayPasswordEdit.Text = "<EPAY_PASSWORD_1>"
+        Me.TextEdit16.Text = "epayuser"
+        Me.TextEdit34.Text = "<EPAY_PASSWORD_1>"
     End Sub
     Private Sub OnClearEPayCredentials(sender As Object, e As EventArgs)
         Me.TextEdit18.Text = "http://internal-gateway.example/api/V1"
-        Me.EPayUserNameEdit.Text = "epayuser"
-        Me.EPayPasswordEdit.Text = "<EPAY_PASSWORD_2>"
+        Me.TextEdit16.Text = "epayuser"
+        Me.TextEdit34.Text = "<EPAY_PASSWORD_2>"
     End Sub
     Private Async Sub OnEPayAuthClick(sender As Object, e As EventArgs)
         Try
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
                 PaymentGateway2.CachedConfig.EPay.POS_TokenRefreshCustomer = loresp.refresh
                 Me.TextEdit15.Text = loresp.refresh
                 PaymentGateway2.CachedConfig.EPay.POS_TokenRefreshCustomerTime = Now
-                Me.EPayRefreshTokenTimeEdit.Text = PaymentGateway2.CachedConfig.EPay.POS_TokenRefreshCustomerTime
+                Me.TextEdit14.Text = PaymentGateway2.CachedConfig.EPay.POS_TokenRefreshCustomerTime
                 ' The cache is updated before persisting, so the new tokens are stored even if the
                 ' form is closed without saving.
                 PaymentGateway2.PersistPosConfig()
@@ -228,8 +228,8 @@ Partial Public NotInheritable Class PaymentSettingsForm
             If Not resp Is Nothing Then
                 PaymentGateway2.CachedConfig.Viva.POS_AccessToken = resp.access_token
                 PaymentGateway2.CachedConfig.Viva.POS_AccessTokenTime = Now
-                Me.VivaAccessTokenEdit.Text = resp.access_token
-                Me.VivaAccessTokenTimeEdit.Text = PaymentGateway2.CachedConfig.Viva.POS_AccessTokenTime
+                Me.TextEdit20.Text = resp.access_token
+                Me.TextEdit35.Text = PaymentGateway2.CachedConfig.Viva.POS_AccessTokenTime
                 PaymentGateway2.PersistPosConfig()
             Else
                 GridHelper.ShowTimedAlert("ΜΗ ΑΠΟΔΟΧΗ API LINK1 - ΛΑΘΟΣ ΣΤΟΙΧΕΙΑ..", 10000)
@@ -240,17 +240,17 @@ Partial Public NotInheritable Class PaymentSettingsForm
         End Try
     End Sub
     Private Sub OnResetVivaDefaults(sender As Object, e As EventArgs)
-        Me.VivaEndpointEdit.Text = "https://api.vivapayments.com/api/orders"
-        Me.VivaEndpoint2Edit.Text = "https://api-demo.vivapayments.com/api/transactions/"
-        Me.VivaClientIdEdit.Text = "<VIVA_CLIENT_ID>"
-        Me.VivaClientSecretEdit.Text = "<VIVA_CLIENT_SECRET>"
+        Me.TextEdit39.Text = "https://api.vivapayments.com/api/orders"
+        Me.TextEdit36.Text = "https://api-demo.vivapayments.com/api/transactions/"
+        Me.TextEdit37.Text = "<VIVA_CLIENT_ID>"
+        Me.TextEdit38.Text = "<VIVA_CLIENT_SECRET>"
     End Sub
     ''' <summary>
     ''' Only the two endpoints are replaced. The client id and secret stay as they are.
     ''' </summary>
     Private Sub OnClearVivaCredentials(sender As Object, e As EventArgs)
-        Me.VivaEndpointEdit.Text = "https://api.vivapayments.com/api/orders"
-        Me.VivaEndpoint2Edit.Text = "https://api.vivapayments.com/api/transactions/"
+        Me.TextEdit39.Text = "https://api.vivapayments.com/api/orders"
+        Me.TextEdit36.Text = "https://api.vivapayments.com/api/transactions/"
     End Sub
     Private Sub OnOpenSectionFour(sender As Object, e As EventArgs)
         Try
@@ -279,10 +279,10 @@ Partial Public NotInheritable Class PaymentSettingsForm
     ''' field toggled here ends up out of step with the rest.
     ''' </summary>
     Private Sub OnSelectVivaClientId(sender As Object, e As EventArgs)
-        AppHelper.TogglePasswordMask(Me.VivaClientIdEdit)
+        AppHelper.TogglePasswordMask(Me.TextEdit37)
     End Sub
     Private Sub OnSelectVivaClientSecret(sender As Object, e As EventArgs)
-        AppHelper.TogglePasswordMask(Me.VivaClientSecretEdit)
+        AppHelper.TogglePasswordMask(Me.TextEdit38)
     End Sub
     Private Async Sub OnNexiAuthClick(sender As Object, e As EventArgs)
         Try
@@ -294,13 +294,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
             loresp = Await PaymentGateway2.ProcessRequestByIdAsync(credentials, Nothing)
             If Not loresp Is Nothing Then
                 PaymentGateway2.CachedConfig.Nexi.POS_TokenAccessCustomer = loresp.access
-                Me.NexiAccessTokenEdit.Text = loresp.access
+                Me.TextEdit26.Text = loresp.access
                 PaymentGateway2.CachedConfig.Nexi.POS_TokenAccessCustomerTime = Now
-                Me.NexiAccessTokenTimeEdit.Text = PaymentGateway2.CachedConfig.Nexi.POS_TokenAccessCustomerTime
+                Me.TextEdit40.Text = PaymentGateway2.CachedConfig.Nexi.POS_TokenAccessCustomerTime
                 PaymentGateway2.CachedConfig.Nexi.POS_TokenRefreshCustomer = loresp.refresh
-                Me.NexiRefreshTokenEdit.Text = loresp.refresh
+                Me.TextEdit42.Text = loresp.refresh
                 PaymentGateway2.CachedConfig.Nexi.POS_TokenRefreshCustomerTime = Now
-                Me.NexiRefreshTokenTimeEdit.Text = PaymentGateway2.CachedConfig.Nexi.POS_TokenRefreshCustomerTime
+                Me.TextEdit41.Text = PaymentGateway2.CachedConfig.Nexi.POS_TokenRefreshCustomerTime
                 PaymentGateway2.PersistPosConfig()
             End If
         Catch ex As Exception
@@ -308,14 +308,14 @@ Partial Public NotInheritable Class PaymentSettingsForm
         End Try
     End Sub
     Private Sub OnResetNexiDefaults(sender As Object, e As EventArgs)
-        Me.NexiEndpointEdit.Text = "https://api.nexigroup.com/v1"
-        Me.NexiUserNameEdit.Text = "nexiuser"
-        Me.NexiPasswordEdit.Text = "<NEXI_PASSWORD>"
+        Me.TextEdit45.Text = "https://api.nexigroup.com/v1"
+        Me.TextEdit43.Text = "nexiuser"
+        Me.TextEdit44.Text = "<NEXI_PASSWORD>"
     End Sub
     Private Sub OnClearNexiCredentials(sender As Object, e As EventArgs)
-        Me.NexiEndpointEdit.Text = "https://ecpsta-api.ecommerce.ubiquity.nexi.it/v1"
-        Me.NexiUserNameEdit.Text = "nexiuser"
-        Me.NexiPasswordEdit.Text = "<NEXI_PASSWORD>"
+        Me.TextEdit45.Text = "https://ecpsta-api.ecommerce.ubiquity.nexi.it/v1"
+        Me.TextEdit43.Text = "nexiuser"
+        Me.TextEdit44.Text = "<NEXI_PASSWORD>"
     End Sub
     Private Sub OnOpenSectionSix(sender As Object, e As EventArgs)
         Try
@@ -336,7 +336,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             Dim listx As List(Of String) = New List(Of String)
             ' This captures the JSON shown before the rebuild, so ReferenceNumber holds the
             ' previous settings, not the ones about to be saved.
-            FormLauncher.ReferenceNumber = Me.SettingsJsonEdit.Text
+            FormLauncher.ReferenceNumber = Me.MemoEdit1.Text
             ' The rebuild must come before the save statement is built from the form and its
             ' control list, so the stored JSON matches the current fields.
             BuildSettingsJson()
@@ -366,19 +366,19 @@ Partial Public NotInheritable Class PaymentSettingsForm
                 Me.AdvancedGroupControl.Visible = True
                 Me.GroupControl4.Visible = True
                 Me.SettingsJsonLabel.Visible = True
-                Me.SettingsJsonEdit.Visible = True
+                Me.MemoEdit1.Visible = True
             Else
                 ' Each call flips the mask on one field, so fields already toggled on their own
                 ' end up in the opposite state.
                 If (e.KeyCode = Keys.P) And e.Alt = True And e.Shift = True Then
-                    AppHelper.TogglePasswordMask(Me.MellonUserNameEdit)
+                    AppHelper.TogglePasswordMask(Me.TextEdit9)
                     AppHelper.TogglePasswordMask(Me.TextEdit10)
-                    AppHelper.TogglePasswordMask(Me.NexiUserNameEdit)
-                    AppHelper.TogglePasswordMask(Me.NexiPasswordEdit)
-                    AppHelper.TogglePasswordMask(Me.EPayUserNameEdit)
-                    AppHelper.TogglePasswordMask(Me.EPayPasswordEdit)
-                    AppHelper.TogglePasswordMask(Me.VivaClientIdEdit)
-                    AppHelper.TogglePasswordMask(Me.VivaClientSecretEdit)
+                    AppHelper.TogglePasswordMask(Me.TextEdit43)
+                    AppHelper.TogglePasswordMask(Me.TextEdit44)
+                    AppHelper.TogglePasswordMask(Me.TextEdit16)
+                    AppHelper.TogglePasswordMask(Me.TextEdit34)
+                    AppHelper.TogglePasswordMask(Me.TextEdit37)
+                    AppHelper.TogglePasswordMask(Me.TextEdit38)
                 End If
             End If
         Catch

@@ -56,487 +56,487 @@ Partial Public NotInheritable Class PaymentSettingsForm
         Dim superToolTip17 As New DevExpress.Utils.SuperToolTip()
         Dim toolTipTitleItem17 As New DevExpress.Utils.ToolTipTitleItem()
         Dim toolTipItem17 As New DevExpress.Utils.ToolTipItem()
-        SetBarManager(New DevExpress.XtraBars.BarManager(Me._components))
-        SetBar1(New DevExpress.XtraBars.Bar())
-        SetBar2(New DevExpress.XtraBars.Bar())
-        SetBar3(New DevExpress.XtraBars.Bar())
-        SetBarButtonItem1(New DevExpress.XtraBars.BarButtonItem())
-        SetBarButtonItem2(New DevExpress.XtraBars.BarButtonItem())
-        SetBarDockControl1(New DevExpress.XtraBars.BarDockControl())
-        SetBarDockControl2(New DevExpress.XtraBars.BarDockControl())
-        SetBarDockControl3(New DevExpress.XtraBars.BarDockControl())
-        SetBarDockControl4(New DevExpress.XtraBars.BarDockControl())
-        SetOpenFileDialog(New System.Windows.Forms.OpenFileDialog())
-        SetBehaviorManager(New DevExpress.Utils.Behaviors.BehaviorManager(Me._components))
-        SetXtraTabControl(New DevExpress.XtraTab.XtraTabControl())
-        SetXtraTabPage3(New DevExpress.XtraTab.XtraTabPage())
-        SetGroupControl2(New DevExpress.XtraEditors.GroupControl())
-        SetTextEdit5(New DevExpress.XtraEditors.TextEdit())
-        SetTextEdit6(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl5(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl6(New DevExpress.XtraEditors.LabelControl())
-        SetSimpleButton4(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit7(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl7(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit8(New DevExpress.XtraEditors.TextEdit())
-        SetGroupControl3(New DevExpress.XtraEditors.GroupControl())
-        SetComboBoxEdit1(New DevExpress.XtraEditors.ComboBoxEdit())
-        SetSimpleButton7(New DevExpress.XtraEditors.SimpleButton())
-        SetSimpleButton6(New DevExpress.XtraEditors.SimpleButton())
-        SetMemoEdit2(New DevExpress.XtraEditors.MemoEdit())
-        SetLabelControl8(New DevExpress.XtraEditors.LabelControl())
-        SetSpinEdit1(New DevExpress.XtraEditors.SpinEdit())
-        SetTextEdit9(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl9(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl10(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit10(New DevExpress.XtraEditors.TextEdit())
-        SetSimpleButton5(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit11(New DevExpress.XtraEditors.TextEdit())
+        Me.BarManager = New DevExpress.XtraBars.BarManager(Me._components)
+        Me.Bar1 = New DevExpress.XtraBars.Bar()
+        Me.Bar2 = New DevExpress.XtraBars.Bar()
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarDockControl1 = New DevExpress.XtraBars.BarDockControl()
+        Me.BarDockControl2 = New DevExpress.XtraBars.BarDockControl()
+        Me.BarDockControl3 = New DevExpress.XtraBars.BarDockControl()
+        Me.BarDockControl4 = New DevExpress.XtraBars.BarDockControl()
+        Me.OpenFileDialog = New System.Windows.Forms.OpenFileDialog()
+        Me.BehaviorManager = New DevExpress.Utils.Behaviors.BehaviorManager(Me._components)
+        Me.XtraTabControl = New DevExpress.XtraTab.XtraTabControl()
+        Me.XtraTabPage3 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.TextEdit5 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit6 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit7 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit8 = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
+        Me.ComboBoxEdit1 = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.SimpleButton7 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton6 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit33 = New DevExpress.XtraEditors.MemoEdit()
+        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
+        Me.SpinEdit1 = New DevExpress.XtraEditors.SpinEdit()
+        Me.TextEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit10 = New DevExpress.XtraEditors.TextEdit()
+        Me.SimpleButton5 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit11 = New DevExpress.XtraEditors.TextEdit()
         LabelControl11 = New DevExpress.XtraEditors.LabelControl()
-        SetXtraTabPage4(New DevExpress.XtraTab.XtraTabPage())
-        SetGroupControl4(New DevExpress.XtraEditors.GroupControl())
-        SetTextEdit12(New DevExpress.XtraEditors.TextEdit())
-        SetTextEdit13(New DevExpress.XtraEditors.TextEdit())
+        Me.XtraTabPage4 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GroupControl4 = New DevExpress.XtraEditors.GroupControl()
+        Me.TextEdit12 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit13 = New DevExpress.XtraEditors.TextEdit()
         LabelControl12 = New DevExpress.XtraEditors.LabelControl()
         LabelControl13 = New DevExpress.XtraEditors.LabelControl()
-        SetSimpleButton8(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit14(New DevExpress.XtraEditors.TextEdit())
+        Me.SimpleButton8 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit14 = New DevExpress.XtraEditors.TextEdit()
         LabelControl14 = New DevExpress.XtraEditors.LabelControl()
-        SetTextEdit15(New DevExpress.XtraEditors.TextEdit())
-        SetGroupControl5(New DevExpress.XtraEditors.GroupControl())
-        SetSimpleButton9(New DevExpress.XtraEditors.SimpleButton())
-        SetSimpleButton10(New DevExpress.XtraEditors.SimpleButton())
-        SetLabelControl15(New DevExpress.XtraEditors.LabelControl())
-        SetSpinEdit2(New DevExpress.XtraEditors.SpinEdit())
-        SetTextEdit16(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl16(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl17(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit17(New DevExpress.XtraEditors.TextEdit())
-        SetSimpleButton11(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit18(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl18(New DevExpress.XtraEditors.LabelControl())
-        SetXtraTabPage5(New DevExpress.XtraTab.XtraTabPage())
-        SetGroupControl7(New DevExpress.XtraEditors.GroupControl())
-        SetTextEdit19(New DevExpress.XtraEditors.TextEdit())
-        SetTextEdit20(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl20(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl21(New DevExpress.XtraEditors.LabelControl())
-        SetSimpleButton15(New DevExpress.XtraEditors.SimpleButton())
-        SetGroupControl6(New DevExpress.XtraEditors.GroupControl())
-        SetSimpleButton16(New DevExpress.XtraEditors.SimpleButton())
-        SetSimpleButton17(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit21(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl22(New DevExpress.XtraEditors.LabelControl())
-        SetSimpleButton12(New DevExpress.XtraEditors.SimpleButton())
-        SetSimpleButton13(New DevExpress.XtraEditors.SimpleButton())
+        Me.TextEdit15 = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl5 = New DevExpress.XtraEditors.GroupControl()
+        Me.SimpleButton9 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton10 = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelControl15 = New DevExpress.XtraEditors.LabelControl()
+        Me.SpinEdit2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.TextEdit16 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl16 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl17 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit34 = New DevExpress.XtraEditors.TextEdit()
+        Me.SimpleButton11 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit18 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl18 = New DevExpress.XtraEditors.LabelControl()
+        Me.XtraTabPage5 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GroupControl7 = New DevExpress.XtraEditors.GroupControl()
+        Me.TextEdit35 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit20 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl20 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl21 = New DevExpress.XtraEditors.LabelControl()
+        Me.SimpleButton15 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GroupControl6 = New DevExpress.XtraEditors.GroupControl()
+        Me.SimpleButton16 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton17 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit36 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl22 = New DevExpress.XtraEditors.LabelControl()
+        Me.SimpleButton12 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton13 = New DevExpress.XtraEditors.SimpleButton()
         LabelControl23 = New DevExpress.XtraEditors.LabelControl()
-        SetSpinEdit3(New DevExpress.XtraEditors.SpinEdit())
-        SetTextEdit23(New DevExpress.XtraEditors.TextEdit())
+        Me.SpinEdit3 = New DevExpress.XtraEditors.SpinEdit()
+        Me.TextEdit37 = New DevExpress.XtraEditors.TextEdit()
         LabelControl24 = New DevExpress.XtraEditors.LabelControl()
-        SetLabelControl25(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit24(New DevExpress.XtraEditors.TextEdit())
-        SetSimpleButton14(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit25(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl19(New DevExpress.XtraEditors.LabelControl())
-        SetXtraTabPage6(New DevExpress.XtraTab.XtraTabPage())
-        SetGroupControl8(New DevExpress.XtraEditors.GroupControl())
-        SetTextEdit22(New DevExpress.XtraEditors.TextEdit())
-        SetTextEdit26(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl26(New DevExpress.XtraEditors.LabelControl())
+        Me.LabelControl25 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit38 = New DevExpress.XtraEditors.TextEdit()
+        Me.SimpleButton14 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit39 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl19 = New DevExpress.XtraEditors.LabelControl()
+        Me.XtraTabPage6 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GroupControl8 = New DevExpress.XtraEditors.GroupControl()
+        Me.TextEdit40 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit26 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl26 = New DevExpress.XtraEditors.LabelControl()
         LabelControl27 = New DevExpress.XtraEditors.LabelControl()
-        SetSimpleButton18(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit27(New DevExpress.XtraEditors.TextEdit())
+        Me.SimpleButton18 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit41 = New DevExpress.XtraEditors.TextEdit()
         LabelControl28 = New DevExpress.XtraEditors.LabelControl()
-        SetTextEdit28(New DevExpress.XtraEditors.TextEdit())
-        SetGroupControl9(New DevExpress.XtraEditors.GroupControl())
-        SetSimpleButton23(New DevExpress.XtraEditors.SimpleButton())
-        SetSimpleButton24(New DevExpress.XtraEditors.SimpleButton())
+        Me.TextEdit42 = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl9 = New DevExpress.XtraEditors.GroupControl()
+        Me.SimpleButton19 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton20 = New DevExpress.XtraEditors.SimpleButton()
         LabelControl29 = New DevExpress.XtraEditors.LabelControl()
-        SetSpinEdit4(New DevExpress.XtraEditors.SpinEdit())
-        SetTextEdit29(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl30(New DevExpress.XtraEditors.LabelControl())
-        SetLabelControl31(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit30(New DevExpress.XtraEditors.TextEdit())
-        SetSimpleButton25(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit31(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl32(New DevExpress.XtraEditors.LabelControl())
-        SetXtraTabPage1(New DevExpress.XtraTab.XtraTabPage())
-        SetGroupControl1(New DevExpress.XtraEditors.GroupControl())
-        SetSimpleButton1(New DevExpress.XtraEditors.SimpleButton())
-        SetSimpleButton2(New DevExpress.XtraEditors.SimpleButton())
-        SetLabelControl1(New DevExpress.XtraEditors.LabelControl())
-        SetSimpleButton3(New DevExpress.XtraEditors.SimpleButton())
-        SetTextEdit1(New DevExpress.XtraEditors.TextEdit())
-        SetTextEdit2(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl2(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit3(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl3(New DevExpress.XtraEditors.LabelControl())
-        SetTextEdit4(New DevExpress.XtraEditors.TextEdit())
-        SetLabelControl4(New DevExpress.XtraEditors.LabelControl())
-        SetXtraTabPage2(New DevExpress.XtraTab.XtraTabPage())
-        SetMemoEdit1(New DevExpress.XtraEditors.MemoEdit())
-        CType(GetBarManager(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetBehaviorManager(), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetXtraTabControl(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetXtraTabControl().SuspendLayout()
-        GetXtraTabPage3().SuspendLayout()
-        CType(GetGroupControl2(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl2().SuspendLayout()
-        CType(GetTextEdit5().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit6().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit7().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit8().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetGroupControl3(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl3().SuspendLayout()
-        CType(GetComboBoxEdit1().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit33().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetSpinEdit1().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit9().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit10().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit11().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        GetXtraTabPage4().SuspendLayout()
-        CType(GetGroupControl4(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl4().SuspendLayout()
-        CType(GetTextEdit12().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit13().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit14().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit15().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetGroupControl5(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl5().SuspendLayout()
-        CType(GetSpinEdit2().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit16().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit34().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit18().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        GetXtraTabPage5().SuspendLayout()
-        CType(GetGroupControl7(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl7().SuspendLayout()
-        CType(GetTextEdit35().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit20().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetGroupControl6(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl6().SuspendLayout()
-        CType(GetTextEdit36().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetSpinEdit3().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit37().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit38().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit39().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        GetXtraTabPage6().SuspendLayout()
-        CType(GetGroupControl8(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl8().SuspendLayout()
-        CType(GetTextEdit40().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit26().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit41().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit42().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetGroupControl9(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl9().SuspendLayout()
-        CType(GetSpinEdit4().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit43().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit44().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit45().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        GetXtraTabPage1().SuspendLayout()
-        CType(GetGroupControl1(), System.ComponentModel.ISupportInitialize).BeginInit()
-        GetGroupControl1().SuspendLayout()
-        CType(GetTextEdit1().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit2().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit3().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(GetTextEdit4().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        GetXtraTabPage2().SuspendLayout()
-        CType(GetMemoEdit1().Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SpinEdit4 = New DevExpress.XtraEditors.SpinEdit()
+        Me.TextEdit43 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl30 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl31 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit44 = New DevExpress.XtraEditors.TextEdit()
+        Me.SimpleButton21 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit45 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl32 = New DevExpress.XtraEditors.LabelControl()
+        Me.XtraTabPage1 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.XtraTabPage2 = New DevExpress.XtraTab.XtraTabPage()
+        Me.MemoEdit1 = New DevExpress.XtraEditors.MemoEdit()
+        CType(Me.BarManager, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BehaviorManager, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XtraTabControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.XtraTabControl.SuspendLayout()
+        Me.XtraTabPage3.SuspendLayout()
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl2.SuspendLayout()
+        CType(Me.TextEdit5.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl3.SuspendLayout()
+        CType(Me.ComboBoxEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit33.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit9.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.XtraTabPage4.SuspendLayout()
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl4.SuspendLayout()
+        CType(Me.TextEdit12.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit13.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit14.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit15.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl5.SuspendLayout()
+        CType(Me.SpinEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit16.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit34.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit18.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.XtraTabPage5.SuspendLayout()
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl7.SuspendLayout()
+        CType(Me.TextEdit35.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit20.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl6.SuspendLayout()
+        CType(Me.TextEdit36.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SpinEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit37.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit38.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit39.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.XtraTabPage6.SuspendLayout()
+        CType(Me.GroupControl8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl8.SuspendLayout()
+        CType(Me.TextEdit40.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit26.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit41.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit42.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl9, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl9.SuspendLayout()
+        CType(Me.SpinEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit43.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit44.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit45.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.XtraTabPage1.SuspendLayout()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.XtraTabPage2.SuspendLayout()
+        CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        GetBarManager().Bars.AddRange(New DevExpress.XtraBars.Bar() {GetBar1(), GetBar2(), GetBar3()})
-        GetBarManager().DockControls.Add(GetBarDockControl1())
-        GetBarManager().DockControls.Add(GetBarDockControl2())
-        GetBarManager().DockControls.Add(GetBarDockControl3())
-        GetBarManager().DockControls.Add(GetBarDockControl4())
-        GetBarManager().Form = Me
-        GetBarManager().Items.AddRange(New DevExpress.XtraBars.BarItem() {GetBarButtonItem1(), GetBarButtonItem2()})
-        GetBarManager().MainMenu = GetBar2()
-        GetBarManager().MaxItemId = 6
-        GetBarManager().StatusBar = GetBar3()
-        GetBar1().BarName = CallerVerifier.GetString2(-1144329550)
-        GetBar1().DockCol = 0
-        GetBar1().DockRow = 1
-        GetBar1().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        GetBar1().OptionsBar.AllowQuickCustomization = False
-        GetBar1().OptionsBar.DrawDragBorder = False
-        GetBar1().Text = CallerVerifier.GetString2(-1144329550)
-        GetBar1().Visible = False
-        GetBar2().BarName = CallerVerifier.GetString2(-1144025303)
-        GetBar2().DockCol = 0
-        GetBar2().DockRow = 0
-        GetBar2().DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        GetBar2().OptionsBar.AllowQuickCustomization = False
-        GetBar2().OptionsBar.DrawDragBorder = False
-        GetBar2().OptionsBar.MultiLine = True
-        GetBar2().OptionsBar.UseWholeRow = True
-        GetBar2().Text = CallerVerifier.GetString2(-1144025303)
-        GetBar3().BarName = CallerVerifier.GetString2(-1144024158)
-        GetBar3().CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
-        GetBar3().DockCol = 0
-        GetBar3().DockRow = 0
-        GetBar3().DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        GetBar3().LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(GetBarButtonItem1()), New DevExpress.XtraBars.LinkPersistInfo(GetBarButtonItem2())})
-        GetBar3().OptionsBar.AllowQuickCustomization = False
-        GetBar3().OptionsBar.DrawDragBorder = False
-        GetBar3().OptionsBar.UseWholeRow = True
-        GetBar3().Text = CallerVerifier.GetString2(-1144024158)
-        GetBarButtonItem1().Caption = CallerVerifier.GetString2(-1144025067)
-        GetBarButtonItem1().Id = 0
-        GetBarButtonItem1().ImageOptions.Image = ImageResources.BitmapResource011()
-        GetBarButtonItem1().Name = CallerVerifier.GetString2(-1144205561)
-        GetBarButtonItem1().PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
-        GetBarButtonItem2().Caption = CallerVerifier.GetString2(-1144011280)
-        GetBarButtonItem2().Id = 5
-        GetBarButtonItem2().ImageOptions.Image = ImageResources.GetBitmap0142()
-        GetBarButtonItem2().Name = CallerVerifier.GetString2(-1144205077)
-        GetBarButtonItem2().PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
-        GetBarDockControl1().CausesValidation = False
-        GetBarDockControl1().Dock = System.Windows.Forms.DockStyle.Top
-        GetBarDockControl1().Location = New System.Drawing.Point(0, 0)
-        GetBarDockControl1().Manager = GetBarManager()
-        GetBarDockControl1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetBarDockControl1().Size = New System.Drawing.Size(643, 41)
-        GetBarDockControl2().CausesValidation = False
-        GetBarDockControl2().Dock = System.Windows.Forms.DockStyle.Bottom
-        GetBarDockControl2().Location = New System.Drawing.Point(0, 430)
-        GetBarDockControl2().Manager = GetBarManager()
-        GetBarDockControl2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetBarDockControl2().Size = New System.Drawing.Size(643, 32)
-        GetBarDockControl3().CausesValidation = False
-        GetBarDockControl3().Dock = System.Windows.Forms.DockStyle.Left
-        GetBarDockControl3().Location = New System.Drawing.Point(0, 41)
-        GetBarDockControl3().Manager = GetBarManager()
-        GetBarDockControl3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetBarDockControl3().Size = New System.Drawing.Size(0, 389)
-        GetBarDockControl4().CausesValidation = False
-        GetBarDockControl4().Dock = System.Windows.Forms.DockStyle.Right
-        GetBarDockControl4().Location = New System.Drawing.Point(643, 41)
-        GetBarDockControl4().Manager = GetBarManager()
-        GetBarDockControl4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetBarDockControl4().Size = New System.Drawing.Size(0, 389)
-        GetOpenFileDialog().RestoreDirectory = True
-        GetXtraTabControl().Dock = System.Windows.Forms.DockStyle.Fill
-        GetXtraTabControl().Location = New System.Drawing.Point(0, 41)
-        GetXtraTabControl().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabControl().Name = CallerVerifier.GetString2(-1144059658)
-        GetXtraTabControl().SelectedTabPage = GetXtraTabPage3()
-        GetXtraTabControl().Size = New System.Drawing.Size(643, 389)
-        GetXtraTabControl().TabIndex = 4
-        GetXtraTabControl().TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {GetXtraTabPage3(), GetXtraTabPage4(), GetXtraTabPage5(), GetXtraTabPage6(), GetXtraTabPage1(), GetXtraTabPage2()})
-        GetXtraTabPage3().Controls.Add(GetGroupControl2())
-        GetXtraTabPage3().Controls.Add(GetGroupControl3())
-        GetXtraTabPage3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabPage3().Name = CallerVerifier.GetString2(-1142035388)
-        GetXtraTabPage3().Size = New System.Drawing.Size(641, 359)
-        GetXtraTabPage3().Text = CallerVerifier.GetString2(-1142035416)
-        GetGroupControl2().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl2().Controls.Add(GetTextEdit5())
-        GetGroupControl2().Controls.Add(GetTextEdit6())
-        GetGroupControl2().Controls.Add(GetLabelControl5())
-        GetGroupControl2().Controls.Add(GetLabelControl1())
-        GetGroupControl2().Controls.Add(GetSimpleButton4())
-        GetGroupControl2().Controls.Add(GetTextEdit7())
-        GetGroupControl2().Controls.Add(GetLabelControl7())
-        GetGroupControl2().Controls.Add(GetTextEdit8())
-        GetGroupControl2().Location = New System.Drawing.Point(3, 183)
-        GetGroupControl2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl2().Name = CallerVerifier.GetString2(-1142035397)
-        GetGroupControl2().Size = New System.Drawing.Size(631, 134)
-        GetGroupControl2().TabIndex = 576
-        GetGroupControl2().Text = CallerVerifier.GetString2(-1142035452)
-        GetGroupControl2().Visible = False
-        GetTextEdit5().Location = New System.Drawing.Point(167, 96)
-        GetTextEdit5().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit5().MenuManager = GetBarManager()
-        GetTextEdit5().Name = CallerVerifier.GetString2(-1142034964)
-        GetTextEdit5().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit5().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit5().TabIndex = 23
-        GetTextEdit6().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit6().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit6().MenuManager = GetBarManager()
-        GetTextEdit6().Name = CallerVerifier.GetString2(-1142034981)
-        GetTextEdit6().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit6().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit6().TabIndex = 19
-        GetLabelControl5().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl5().Location = New System.Drawing.Point(14, 100)
-        GetLabelControl5().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl5().Name = CallerVerifier.GetString2(-1144248313)
-        GetLabelControl5().Size = New System.Drawing.Size(134, 16)
-        GetLabelControl5().TabIndex = 571
-        GetLabelControl5().Text = CallerVerifier.GetString2(-1142035014)
-        GetLabelControl1().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl1().Location = New System.Drawing.Point(14, 36)
-        GetLabelControl1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl1().Name = CallerVerifier.GetString2(-1144248248)
-        GetLabelControl1().Size = New System.Drawing.Size(141, 16)
-        GetLabelControl1().TabIndex = 566
-        GetLabelControl1().Text = CallerVerifier.GetString2(-1142035095)
-        GetSimpleButton4().ImageOptions.Image = ImageResources.GetBitmap001()
-        GetSimpleButton4().Location = New System.Drawing.Point(562, 32)
-        GetSimpleButton4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton4().Name = CallerVerifier.GetString2(-1142086505)
-        GetSimpleButton4().Size = New System.Drawing.Size(45, 25)
+        Me.BarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1, Me.Bar2, Me.Bar3})
+        Me.BarManager.DockControls.Add(Me.BarDockControl1)
+        Me.BarManager.DockControls.Add(Me.BarDockControl2)
+        Me.BarManager.DockControls.Add(Me.BarDockControl3)
+        Me.BarManager.DockControls.Add(Me.BarDockControl4)
+        Me.BarManager.Form = Me
+        Me.BarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.BarButtonItem1, Me.BarButtonItem2})
+        Me.BarManager.MainMenu = Me.Bar2
+        Me.BarManager.MaxItemId = 6
+        Me.BarManager.StatusBar = Me.Bar3
+        Me.Bar1.BarName = CallerVerifier.GetString2(-1144329550)
+        Me.Bar1.DockCol = 0
+        Me.Bar1.DockRow = 1
+        Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar1.OptionsBar.AllowQuickCustomization = False
+        Me.Bar1.OptionsBar.DrawDragBorder = False
+        Me.Bar1.Text = CallerVerifier.GetString2(-1144329550)
+        Me.Bar1.Visible = False
+        Me.Bar2.BarName = CallerVerifier.GetString2(-1144025303)
+        Me.Bar2.DockCol = 0
+        Me.Bar2.DockRow = 0
+        Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar2.OptionsBar.AllowQuickCustomization = False
+        Me.Bar2.OptionsBar.DrawDragBorder = False
+        Me.Bar2.OptionsBar.MultiLine = True
+        Me.Bar2.OptionsBar.UseWholeRow = True
+        Me.Bar2.Text = CallerVerifier.GetString2(-1144025303)
+        Me.Bar3.BarName = CallerVerifier.GetString2(-1144024158)
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem2)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = CallerVerifier.GetString2(-1144024158)
+        Me.BarButtonItem1.Caption = CallerVerifier.GetString2(-1144025067)
+        Me.BarButtonItem1.Id = 0
+        Me.BarButtonItem1.ImageOptions.Image = ImageResources.BitmapResource011()
+        Me.BarButtonItem1.Name = CallerVerifier.GetString2(-1144205561)
+        Me.BarButtonItem1.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.BarButtonItem2.Caption = CallerVerifier.GetString2(-1144011280)
+        Me.BarButtonItem2.Id = 5
+        Me.BarButtonItem2.ImageOptions.Image = ImageResources.GetBitmap0142()
+        Me.BarButtonItem2.Name = CallerVerifier.GetString2(-1144205077)
+        Me.BarButtonItem2.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.BarDockControl1.CausesValidation = False
+        Me.BarDockControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BarDockControl1.Location = New System.Drawing.Point(0, 0)
+        Me.BarDockControl1.Manager = Me.BarManager
+        Me.BarDockControl1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BarDockControl1.Size = New System.Drawing.Size(643, 41)
+        Me.BarDockControl2.CausesValidation = False
+        Me.BarDockControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BarDockControl2.Location = New System.Drawing.Point(0, 430)
+        Me.BarDockControl2.Manager = Me.BarManager
+        Me.BarDockControl2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BarDockControl2.Size = New System.Drawing.Size(643, 32)
+        Me.BarDockControl3.CausesValidation = False
+        Me.BarDockControl3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.BarDockControl3.Location = New System.Drawing.Point(0, 41)
+        Me.BarDockControl3.Manager = Me.BarManager
+        Me.BarDockControl3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BarDockControl3.Size = New System.Drawing.Size(0, 389)
+        Me.BarDockControl4.CausesValidation = False
+        Me.BarDockControl4.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BarDockControl4.Location = New System.Drawing.Point(643, 41)
+        Me.BarDockControl4.Manager = Me.BarManager
+        Me.BarDockControl4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BarDockControl4.Size = New System.Drawing.Size(0, 389)
+        Me.OpenFileDialog.RestoreDirectory = True
+        Me.XtraTabControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.XtraTabControl.Location = New System.Drawing.Point(0, 41)
+        Me.XtraTabControl.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabControl.Name = CallerVerifier.GetString2(-1144059658)
+        Me.XtraTabControl.SelectedTabPage = Me.XtraTabPage3
+        Me.XtraTabControl.Size = New System.Drawing.Size(643, 389)
+        Me.XtraTabControl.TabIndex = 4
+        Me.XtraTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage3, Me.XtraTabPage4, Me.XtraTabPage5, Me.XtraTabPage6, Me.XtraTabPage1, Me.XtraTabPage2})
+        Me.XtraTabPage3.Controls.Add(Me.GroupControl2)
+        Me.XtraTabPage3.Controls.Add(Me.GroupControl3)
+        Me.XtraTabPage3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage3.Name = CallerVerifier.GetString2(-1142035388)
+        Me.XtraTabPage3.Size = New System.Drawing.Size(641, 359)
+        Me.XtraTabPage3.Text = CallerVerifier.GetString2(-1142035416)
+        Me.GroupControl2.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl2.Controls.Add(Me.TextEdit5)
+        Me.GroupControl2.Controls.Add(Me.TextEdit6)
+        Me.GroupControl2.Controls.Add(Me.LabelControl5)
+        Me.GroupControl2.Controls.Add(Me.LabelControl1)
+        Me.GroupControl2.Controls.Add(Me.SimpleButton4)
+        Me.GroupControl2.Controls.Add(Me.TextEdit7)
+        Me.GroupControl2.Controls.Add(Me.LabelControl7)
+        Me.GroupControl2.Controls.Add(Me.TextEdit8)
+        Me.GroupControl2.Location = New System.Drawing.Point(3, 183)
+        Me.GroupControl2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl2.Name = CallerVerifier.GetString2(-1142035397)
+        Me.GroupControl2.Size = New System.Drawing.Size(631, 134)
+        Me.GroupControl2.TabIndex = 576
+        Me.GroupControl2.Text = CallerVerifier.GetString2(-1142035452)
+        Me.GroupControl2.Visible = False
+        Me.TextEdit5.Location = New System.Drawing.Point(167, 96)
+        Me.TextEdit5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit5.MenuManager = Me.BarManager
+        Me.TextEdit5.Name = CallerVerifier.GetString2(-1142034964)
+        Me.TextEdit5.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit5.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit5.TabIndex = 23
+        Me.TextEdit6.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit6.MenuManager = Me.BarManager
+        Me.TextEdit6.Name = CallerVerifier.GetString2(-1142034981)
+        Me.TextEdit6.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit6.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit6.TabIndex = 19
+        Me.LabelControl5.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl5.Location = New System.Drawing.Point(14, 100)
+        Me.LabelControl5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl5.Name = CallerVerifier.GetString2(-1144248313)
+        Me.LabelControl5.Size = New System.Drawing.Size(134, 16)
+        Me.LabelControl5.TabIndex = 571
+        Me.LabelControl5.Text = CallerVerifier.GetString2(-1142035014)
+        Me.LabelControl1.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl1.Location = New System.Drawing.Point(14, 36)
+        Me.LabelControl1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl1.Name = CallerVerifier.GetString2(-1144248248)
+        Me.LabelControl1.Size = New System.Drawing.Size(141, 16)
+        Me.LabelControl1.TabIndex = 566
+        Me.LabelControl1.Text = CallerVerifier.GetString2(-1142035095)
+        Me.SimpleButton4.ImageOptions.Image = ImageResources.GetBitmap001()
+        Me.SimpleButton4.Location = New System.Drawing.Point(562, 32)
+        Me.SimpleButton4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton4.Name = CallerVerifier.GetString2(-1142086505)
+        Me.SimpleButton4.Size = New System.Drawing.Size(45, 25)
         toolTipTitleItem1.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem1.Text = CallerVerifier.GetString2(-1142035084)
         superToolTip1.Items.Add(toolTipTitleItem1)
         superToolTip1.Items.Add(toolTipItem1)
-        GetSimpleButton4().SuperTip = superToolTip1
-        GetSimpleButton4().TabIndex = 573
-        GetSimpleButton4().ToolTipTitle = CallerVerifier.GetString2(-1142034884)
-        GetTextEdit7().Location = New System.Drawing.Point(372, 96)
-        GetTextEdit7().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit7().MenuManager = GetBarManager()
-        GetTextEdit7().Name = CallerVerifier.GetString2(-1142034920)
-        GetTextEdit7().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit7().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit7().TabIndex = 25
-        GetLabelControl7().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl7().Location = New System.Drawing.Point(14, 68)
-        GetLabelControl7().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl7().Name = CallerVerifier.GetString2(-1144056505)
-        GetLabelControl7().Size = New System.Drawing.Size(146, 16)
-        GetLabelControl7().TabIndex = 568
-        GetLabelControl7().Text = CallerVerifier.GetString2(-1142034442)
-        GetTextEdit8().Location = New System.Drawing.Point(167, 64)
-        GetTextEdit8().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit8().MenuManager = GetBarManager()
-        GetTextEdit8().Name = CallerVerifier.GetString2(-1142034480)
-        GetTextEdit8().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit8().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit8().TabIndex = 21
-        GetGroupControl3().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl3().Controls.Add(GetComboBoxEdit1())
-        GetGroupControl3().Controls.Add(GetSimpleButton7())
-        GetGroupControl3().Controls.Add(GetSimpleButton6())
-        GetGroupControl3().Controls.Add(GetTextEdit33())
-        GetGroupControl3().Controls.Add(GetLabelControl8())
-        GetGroupControl3().Controls.Add(GetSpinEdit1())
-        GetGroupControl3().Controls.Add(GetTextEdit9())
-        GetGroupControl3().Controls.Add(GetLabelControl9())
-        GetGroupControl3().Controls.Add(GetLabelControl10())
-        GetGroupControl3().Controls.Add(GetTextEdit10())
-        GetGroupControl3().Controls.Add(GetSimpleButton5())
-        GetGroupControl3().Controls.Add(GetTextEdit11())
-        GetGroupControl3().Controls.Add(LabelControl11)
-        GetGroupControl3().Location = New System.Drawing.Point(3, 4)
-        GetGroupControl3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl3().Name = CallerVerifier.GetString2(-1142034506)
-        GetGroupControl3().Size = New System.Drawing.Size(631, 171)
-        GetGroupControl3().TabIndex = 575
-        GetGroupControl3().Text = CallerVerifier.GetString2(-1142034543)
-        GetComboBoxEdit1().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetComboBoxEdit1().Location = New System.Drawing.Point(531, 32)
-        GetComboBoxEdit1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetComboBoxEdit1().Name = CallerVerifier.GetString2(-1144515724)
-        GetComboBoxEdit1().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetComboBoxEdit1().Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        GetComboBoxEdit1().Properties.MaxLength = 50
-        GetComboBoxEdit1().Size = New System.Drawing.Size(82, 22)
-        GetComboBoxEdit1().TabIndex = 639
-        GetSimpleButton7().Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetSimpleButton7().Appearance.Options.UseFont = True
-        GetSimpleButton7().ImageOptions.Image = ImageResources.GetBitmap1045()
-        GetSimpleButton7().Location = New System.Drawing.Point(9, 59)
-        GetSimpleButton7().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton7().Name = CallerVerifier.GetString2(-1144102403)
-        GetSimpleButton7().Size = New System.Drawing.Size(147, 34)
+        Me.SimpleButton4.SuperTip = superToolTip1
+        Me.SimpleButton4.TabIndex = 573
+        Me.SimpleButton4.ToolTipTitle = CallerVerifier.GetString2(-1142034884)
+        Me.TextEdit7.Location = New System.Drawing.Point(372, 96)
+        Me.TextEdit7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit7.MenuManager = Me.BarManager
+        Me.TextEdit7.Name = CallerVerifier.GetString2(-1142034920)
+        Me.TextEdit7.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit7.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit7.TabIndex = 25
+        Me.LabelControl7.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl7.Location = New System.Drawing.Point(14, 68)
+        Me.LabelControl7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl7.Name = CallerVerifier.GetString2(-1144056505)
+        Me.LabelControl7.Size = New System.Drawing.Size(146, 16)
+        Me.LabelControl7.TabIndex = 568
+        Me.LabelControl7.Text = CallerVerifier.GetString2(-1142034442)
+        Me.TextEdit8.Location = New System.Drawing.Point(167, 64)
+        Me.TextEdit8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit8.MenuManager = Me.BarManager
+        Me.TextEdit8.Name = CallerVerifier.GetString2(-1142034480)
+        Me.TextEdit8.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit8.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit8.TabIndex = 21
+        Me.GroupControl3.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl3.Controls.Add(Me.ComboBoxEdit1)
+        Me.GroupControl3.Controls.Add(Me.SimpleButton7)
+        Me.GroupControl3.Controls.Add(Me.SimpleButton6)
+        Me.GroupControl3.Controls.Add(Me.TextEdit33)
+        Me.GroupControl3.Controls.Add(Me.LabelControl8)
+        Me.GroupControl3.Controls.Add(Me.SpinEdit1)
+        Me.GroupControl3.Controls.Add(Me.TextEdit9)
+        Me.GroupControl3.Controls.Add(Me.LabelControl9)
+        Me.GroupControl3.Controls.Add(Me.LabelControl10)
+        Me.GroupControl3.Controls.Add(Me.TextEdit10)
+        Me.GroupControl3.Controls.Add(Me.SimpleButton5)
+        Me.GroupControl3.Controls.Add(Me.TextEdit11)
+        Me.GroupControl3.Controls.Add(LabelControl11)
+        Me.GroupControl3.Location = New System.Drawing.Point(3, 4)
+        Me.GroupControl3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl3.Name = CallerVerifier.GetString2(-1142034506)
+        Me.GroupControl3.Size = New System.Drawing.Size(631, 171)
+        Me.GroupControl3.TabIndex = 575
+        Me.GroupControl3.Text = CallerVerifier.GetString2(-1142034543)
+        Me.ComboBoxEdit1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.ComboBoxEdit1.Location = New System.Drawing.Point(531, 32)
+        Me.ComboBoxEdit1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.ComboBoxEdit1.Name = CallerVerifier.GetString2(-1144515724)
+        Me.ComboBoxEdit1.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.ComboBoxEdit1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.ComboBoxEdit1.Properties.MaxLength = 50
+        Me.ComboBoxEdit1.Size = New System.Drawing.Size(82, 22)
+        Me.ComboBoxEdit1.TabIndex = 639
+        Me.SimpleButton7.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.SimpleButton7.Appearance.Options.UseFont = True
+        Me.SimpleButton7.ImageOptions.Image = ImageResources.GetBitmap1045()
+        Me.SimpleButton7.Location = New System.Drawing.Point(9, 59)
+        Me.SimpleButton7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton7.Name = CallerVerifier.GetString2(-1144102403)
+        Me.SimpleButton7.Size = New System.Drawing.Size(147, 34)
         toolTipTitleItem2.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem2.Text = CallerVerifier.GetString2(-1142072787)
         superToolTip2.Items.Add(toolTipTitleItem2)
         superToolTip2.Items.Add(toolTipItem2)
-        GetSimpleButton7().SuperTip = superToolTip2
-        GetSimpleButton7().TabIndex = 637
-        GetSimpleButton7().Text = CallerVerifier.GetString2(-1144024516)
-        GetSimpleButton7().ToolTipTitle = CallerVerifier.GetString2(-1143523764)
-        GetSimpleButton6().ImageOptions.Image = ImageResources.GetBitmap087()
-        GetSimpleButton6().Location = New System.Drawing.Point(353, 64)
-        GetSimpleButton6().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton6().Name = CallerVerifier.GetString2(-1144060566)
-        GetSimpleButton6().Size = New System.Drawing.Size(173, 31)
+        Me.SimpleButton7.SuperTip = superToolTip2
+        Me.SimpleButton7.TabIndex = 637
+        Me.SimpleButton7.Text = CallerVerifier.GetString2(-1144024516)
+        Me.SimpleButton7.ToolTipTitle = CallerVerifier.GetString2(-1143523764)
+        Me.SimpleButton6.ImageOptions.Image = ImageResources.GetBitmap087()
+        Me.SimpleButton6.Location = New System.Drawing.Point(353, 64)
+        Me.SimpleButton6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton6.Name = CallerVerifier.GetString2(-1144060566)
+        Me.SimpleButton6.Size = New System.Drawing.Size(173, 31)
         toolTipTitleItem3.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem3.Text = CallerVerifier.GetString2(-1143523995)
         superToolTip3.Items.Add(toolTipTitleItem3)
         superToolTip3.Items.Add(toolTipItem3)
-        GetSimpleButton6().SuperTip = superToolTip3
-        GetSimpleButton6().TabIndex = 636
-        GetSimpleButton6().Text = CallerVerifier.GetString2(-1142034622)
-        GetTextEdit33().Location = New System.Drawing.Point(531, 138)
-        GetTextEdit33().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit33().MenuManager = GetBarManager()
-        GetTextEdit33().Name = CallerVerifier.GetString2(-1144025505)
-        GetTextEdit33().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit33().Properties.Appearance.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
-        GetTextEdit33().Properties.Appearance.Options.UseBackColor = True
-        GetTextEdit33().Size = New System.Drawing.Size(73, 23)
-        GetTextEdit33().TabIndex = 584
-        GetTextEdit33().Visible = False
-        GetLabelControl8().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl8().Location = New System.Drawing.Point(418, 139)
-        GetLabelControl8().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl8().Name = CallerVerifier.GetString2(-1144054149)
-        GetLabelControl8().Size = New System.Drawing.Size(47, 16)
-        GetLabelControl8().TabIndex = 581
-        GetLabelControl8().Text = CallerVerifier.GetString2(-1144503444)
-        GetSpinEdit1().EditValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit1().Location = New System.Drawing.Point(469, 135)
-        GetSpinEdit1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSpinEdit1().MenuManager = GetBarManager()
-        GetSpinEdit1().Name = CallerVerifier.GetString2(-1142034625)
-        GetSpinEdit1().Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        GetSpinEdit1().Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
-        GetSpinEdit1().Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit1().Size = New System.Drawing.Size(57, 24)
+        Me.SimpleButton6.SuperTip = superToolTip3
+        Me.SimpleButton6.TabIndex = 636
+        Me.SimpleButton6.Text = CallerVerifier.GetString2(-1142034622)
+        Me.TextEdit33.Location = New System.Drawing.Point(531, 138)
+        Me.TextEdit33.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit33.MenuManager = Me.BarManager
+        Me.TextEdit33.Name = CallerVerifier.GetString2(-1144025505)
+        Me.TextEdit33.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit33.Properties.Appearance.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
+        Me.TextEdit33.Properties.Appearance.Options.UseBackColor = True
+        Me.TextEdit33.Size = New System.Drawing.Size(73, 23)
+        Me.TextEdit33.TabIndex = 584
+        Me.TextEdit33.Visible = False
+        Me.LabelControl8.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl8.Location = New System.Drawing.Point(418, 139)
+        Me.LabelControl8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl8.Name = CallerVerifier.GetString2(-1144054149)
+        Me.LabelControl8.Size = New System.Drawing.Size(47, 16)
+        Me.LabelControl8.TabIndex = 581
+        Me.LabelControl8.Text = CallerVerifier.GetString2(-1144503444)
+        Me.SpinEdit1.EditValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit1.Location = New System.Drawing.Point(469, 135)
+        Me.SpinEdit1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SpinEdit1.MenuManager = Me.BarManager
+        Me.SpinEdit1.Name = CallerVerifier.GetString2(-1142034625)
+        Me.SpinEdit1.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.SpinEdit1.Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
+        Me.SpinEdit1.Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit1.Size = New System.Drawing.Size(57, 24)
         toolTipTitleItem4.Text = CallerVerifier.GetString2(-1144102597)
         superToolTip4.Items.Add(toolTipTitleItem4)
         superToolTip4.Items.Add(toolTipItem4)
-        GetSpinEdit1().SuperTip = superToolTip4
-        GetSpinEdit1().TabIndex = 580
-        GetTextEdit9().Location = New System.Drawing.Point(167, 102)
-        GetTextEdit9().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit9().MenuManager = GetBarManager()
-        GetTextEdit9().Name = CallerVerifier.GetString2(-1142034686)
-        GetTextEdit9().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit9().Properties.PasswordChar = "*"c
-        GetTextEdit9().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit9().TabIndex = 15
-        GetLabelControl9().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl9().Location = New System.Drawing.Point(13, 106)
-        GetLabelControl9().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl9().Name = CallerVerifier.GetString2(-1144248026)
-        GetLabelControl9().Size = New System.Drawing.Size(58, 16)
-        GetLabelControl9().TabIndex = 537
-        GetLabelControl9().Text = CallerVerifier.GetString2(-1144134800)
-        GetLabelControl10().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl10().Location = New System.Drawing.Point(13, 138)
-        GetLabelControl10().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl10().Name = CallerVerifier.GetString2(-1144248037)
-        GetLabelControl10().Size = New System.Drawing.Size(55, 16)
-        GetLabelControl10().TabIndex = 553
-        GetLabelControl10().Text = CallerVerifier.GetString2(-1144134847)
-        GetTextEdit10().Location = New System.Drawing.Point(167, 134)
-        GetTextEdit10().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit10().MenuManager = GetBarManager()
-        GetTextEdit10().Name = CallerVerifier.GetString2(-1142034196)
-        GetTextEdit10().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit10().Properties.PasswordChar = "*"c
-        GetTextEdit10().Size = New System.Drawing.Size(225, 22)
-        GetTextEdit10().TabIndex = 17
-        GetSimpleButton5().ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142957612)), System.Drawing.Image)
-        GetSimpleButton5().Location = New System.Drawing.Point(167, 64)
-        GetSimpleButton5().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton5().Name = CallerVerifier.GetString2(-1144242045)
-        GetSimpleButton5().Size = New System.Drawing.Size(180, 31)
-        GetSimpleButton5().TabIndex = 551
-        GetSimpleButton5().Text = CallerVerifier.GetString2(-1142034226)
-        GetSimpleButton5().ToolTip = CallerVerifier.GetString2(-1142034226)
-        GetTextEdit11().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit11().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit11().MenuManager = GetBarManager()
-        GetTextEdit11().Name = CallerVerifier.GetString2(-1142034271)
-        GetTextEdit11().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit11().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit11().TabIndex = 1
+        Me.SpinEdit1.SuperTip = superToolTip4
+        Me.SpinEdit1.TabIndex = 580
+        Me.TextEdit9.Location = New System.Drawing.Point(167, 102)
+        Me.TextEdit9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit9.MenuManager = Me.BarManager
+        Me.TextEdit9.Name = CallerVerifier.GetString2(-1142034686)
+        Me.TextEdit9.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit9.Properties.PasswordChar = "*"c
+        Me.TextEdit9.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit9.TabIndex = 15
+        Me.LabelControl9.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl9.Location = New System.Drawing.Point(13, 106)
+        Me.LabelControl9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl9.Name = CallerVerifier.GetString2(-1144248026)
+        Me.LabelControl9.Size = New System.Drawing.Size(58, 16)
+        Me.LabelControl9.TabIndex = 537
+        Me.LabelControl9.Text = CallerVerifier.GetString2(-1144134800)
+        Me.LabelControl10.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl10.Location = New System.Drawing.Point(13, 138)
+        Me.LabelControl10.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl10.Name = CallerVerifier.GetString2(-1144248037)
+        Me.LabelControl10.Size = New System.Drawing.Size(55, 16)
+        Me.LabelControl10.TabIndex = 553
+        Me.LabelControl10.Text = CallerVerifier.GetString2(-1144134847)
+        Me.TextEdit10.Location = New System.Drawing.Point(167, 134)
+        Me.TextEdit10.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit10.MenuManager = Me.BarManager
+        Me.TextEdit10.Name = CallerVerifier.GetString2(-1142034196)
+        Me.TextEdit10.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit10.Properties.PasswordChar = "*"c
+        Me.TextEdit10.Size = New System.Drawing.Size(225, 22)
+        Me.TextEdit10.TabIndex = 17
+        Me.SimpleButton5.ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142957612)), System.Drawing.Image)
+        Me.SimpleButton5.Location = New System.Drawing.Point(167, 64)
+        Me.SimpleButton5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton5.Name = CallerVerifier.GetString2(-1144242045)
+        Me.SimpleButton5.Size = New System.Drawing.Size(180, 31)
+        Me.SimpleButton5.TabIndex = 551
+        Me.SimpleButton5.Text = CallerVerifier.GetString2(-1142034226)
+        Me.SimpleButton5.ToolTip = CallerVerifier.GetString2(-1142034226)
+        Me.TextEdit11.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit11.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit11.MenuManager = Me.BarManager
+        Me.TextEdit11.Name = CallerVerifier.GetString2(-1142034271)
+        Me.TextEdit11.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit11.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit11.TabIndex = 1
         LabelControl11.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl11.Location = New System.Drawing.Point(13, 36)
         LabelControl11.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -544,42 +544,42 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl11.Size = New System.Drawing.Size(105, 16)
         LabelControl11.TabIndex = 535
         LabelControl11.Text = CallerVerifier.GetString2(-1142034293)
-        GetXtraTabPage4().Controls.Add(GetGroupControl4())
-        GetXtraTabPage4().Controls.Add(GetGroupControl5())
-        GetXtraTabPage4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabPage4().Name = CallerVerifier.GetString2(-1142034286)
-        GetXtraTabPage4().Size = New System.Drawing.Size(641, 349)
-        GetXtraTabPage4().Text = CallerVerifier.GetString2(-1142034336)
-        GetGroupControl4().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl4().Controls.Add(GetTextEdit12())
-        GetGroupControl4().Controls.Add(GetTextEdit13())
-        GetGroupControl4().Controls.Add(LabelControl12)
-        GetGroupControl4().Controls.Add(LabelControl13)
-        GetGroupControl4().Controls.Add(GetSimpleButton8())
-        GetGroupControl4().Controls.Add(GetTextEdit14())
-        GetGroupControl4().Controls.Add(LabelControl14)
-        GetGroupControl4().Controls.Add(GetTextEdit15())
-        GetGroupControl4().Location = New System.Drawing.Point(3, 175)
-        GetGroupControl4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl4().Name = CallerVerifier.GetString2(-1142034307)
-        GetGroupControl4().Size = New System.Drawing.Size(631, 134)
-        GetGroupControl4().TabIndex = 578
-        GetGroupControl4().Text = CallerVerifier.GetString2(-1142034344)
-        GetGroupControl4().Visible = False
-        GetTextEdit12().Location = New System.Drawing.Point(167, 96)
-        GetTextEdit12().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit12().MenuManager = GetBarManager()
-        GetTextEdit12().Name = CallerVerifier.GetString2(-1142034398)
-        GetTextEdit12().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit12().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit12().TabIndex = 23
-        GetTextEdit13().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit13().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit13().MenuManager = GetBarManager()
-        GetTextEdit13().Name = CallerVerifier.GetString2(-1142034407)
-        GetTextEdit13().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit13().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit13().TabIndex = 19
+        Me.XtraTabPage4.Controls.Add(Me.GroupControl4)
+        Me.XtraTabPage4.Controls.Add(Me.GroupControl5)
+        Me.XtraTabPage4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage4.Name = CallerVerifier.GetString2(-1142034286)
+        Me.XtraTabPage4.Size = New System.Drawing.Size(641, 349)
+        Me.XtraTabPage4.Text = CallerVerifier.GetString2(-1142034336)
+        Me.GroupControl4.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl4.Controls.Add(Me.TextEdit12)
+        Me.GroupControl4.Controls.Add(Me.TextEdit13)
+        Me.GroupControl4.Controls.Add(LabelControl12)
+        Me.GroupControl4.Controls.Add(LabelControl13)
+        Me.GroupControl4.Controls.Add(Me.SimpleButton8)
+        Me.GroupControl4.Controls.Add(Me.TextEdit14)
+        Me.GroupControl4.Controls.Add(LabelControl14)
+        Me.GroupControl4.Controls.Add(Me.TextEdit15)
+        Me.GroupControl4.Location = New System.Drawing.Point(3, 175)
+        Me.GroupControl4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl4.Name = CallerVerifier.GetString2(-1142034307)
+        Me.GroupControl4.Size = New System.Drawing.Size(631, 134)
+        Me.GroupControl4.TabIndex = 578
+        Me.GroupControl4.Text = CallerVerifier.GetString2(-1142034344)
+        Me.GroupControl4.Visible = False
+        Me.TextEdit12.Location = New System.Drawing.Point(167, 96)
+        Me.TextEdit12.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit12.MenuManager = Me.BarManager
+        Me.TextEdit12.Name = CallerVerifier.GetString2(-1142034398)
+        Me.TextEdit12.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit12.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit12.TabIndex = 23
+        Me.TextEdit13.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit13.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit13.MenuManager = Me.BarManager
+        Me.TextEdit13.Name = CallerVerifier.GetString2(-1142034407)
+        Me.TextEdit13.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit13.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit13.TabIndex = 19
         LabelControl12.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl12.Location = New System.Drawing.Point(14, 100)
         LabelControl12.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -594,25 +594,25 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl13.Size = New System.Drawing.Size(141, 16)
         LabelControl13.TabIndex = 566
         LabelControl13.Text = CallerVerifier.GetString2(-1142035095)
-        GetSimpleButton8().ImageOptions.Image = ImageResources.GetBitmap001()
-        GetSimpleButton8().Location = New System.Drawing.Point(562, 32)
-        GetSimpleButton8().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton8().Name = CallerVerifier.GetString2(-1144102569)
-        GetSimpleButton8().Size = New System.Drawing.Size(45, 25)
+        Me.SimpleButton8.ImageOptions.Image = ImageResources.GetBitmap001()
+        Me.SimpleButton8.Location = New System.Drawing.Point(562, 32)
+        Me.SimpleButton8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton8.Name = CallerVerifier.GetString2(-1144102569)
+        Me.SimpleButton8.Size = New System.Drawing.Size(45, 25)
         toolTipTitleItem5.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem5.Text = CallerVerifier.GetString2(-1142035084)
         superToolTip5.Items.Add(toolTipTitleItem5)
         superToolTip5.Items.Add(toolTipItem5)
-        GetSimpleButton8().SuperTip = superToolTip5
-        GetSimpleButton8().TabIndex = 573
-        GetSimpleButton8().ToolTipTitle = CallerVerifier.GetString2(-1142034884)
-        GetTextEdit14().Location = New System.Drawing.Point(372, 96)
-        GetTextEdit14().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit14().MenuManager = GetBarManager()
-        GetTextEdit14().Name = CallerVerifier.GetString2(-1142033928)
-        GetTextEdit14().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit14().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit14().TabIndex = 25
+        Me.SimpleButton8.SuperTip = superToolTip5
+        Me.SimpleButton8.TabIndex = 573
+        Me.SimpleButton8.ToolTipTitle = CallerVerifier.GetString2(-1142034884)
+        Me.TextEdit14.Location = New System.Drawing.Point(372, 96)
+        Me.TextEdit14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit14.MenuManager = Me.BarManager
+        Me.TextEdit14.Name = CallerVerifier.GetString2(-1142033928)
+        Me.TextEdit14.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit14.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit14.TabIndex = 25
         LabelControl14.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl14.Location = New System.Drawing.Point(14, 68)
         LabelControl14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -620,271 +620,271 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl14.Size = New System.Drawing.Size(146, 16)
         LabelControl14.TabIndex = 568
         LabelControl14.Text = CallerVerifier.GetString2(-1142034442)
-        GetTextEdit15().Location = New System.Drawing.Point(167, 64)
-        GetTextEdit15().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit15().MenuManager = GetBarManager()
-        GetTextEdit15().Name = CallerVerifier.GetString2(-1142033962)
-        GetTextEdit15().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit15().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit15().TabIndex = 21
-        GetGroupControl5().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl5().Controls.Add(GetSimpleButton9())
-        GetGroupControl5().Controls.Add(GetSimpleButton10())
-        GetGroupControl5().Controls.Add(GetLabelControl15())
-        GetGroupControl5().Controls.Add(GetSpinEdit2())
-        GetGroupControl5().Controls.Add(GetTextEdit16())
-        GetGroupControl5().Controls.Add(GetLabelControl6())
-        GetGroupControl5().Controls.Add(GetLabelControl17())
-        GetGroupControl5().Controls.Add(GetTextEdit34())
-        GetGroupControl5().Controls.Add(GetSimpleButton11())
-        GetGroupControl5().Controls.Add(GetTextEdit18())
-        GetGroupControl5().Controls.Add(GetLabelControl18())
-        GetGroupControl5().Location = New System.Drawing.Point(3, 4)
-        GetGroupControl5().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl5().Name = CallerVerifier.GetString2(-1144004115)
-        GetGroupControl5().Size = New System.Drawing.Size(631, 162)
-        GetGroupControl5().TabIndex = 577
-        GetGroupControl5().Text = CallerVerifier.GetString2(-1142033996)
-        GetSimpleButton9().Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetSimpleButton9().Appearance.Options.UseFont = True
-        GetSimpleButton9().ImageOptions.Image = ImageResources.GetBitmap1045()
-        GetSimpleButton9().Location = New System.Drawing.Point(9, 57)
-        GetSimpleButton9().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton9().Name = CallerVerifier.GetString2(-1144060421)
-        GetSimpleButton9().Size = New System.Drawing.Size(147, 34)
+        Me.TextEdit15.Location = New System.Drawing.Point(167, 64)
+        Me.TextEdit15.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit15.MenuManager = Me.BarManager
+        Me.TextEdit15.Name = CallerVerifier.GetString2(-1142033962)
+        Me.TextEdit15.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit15.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit15.TabIndex = 21
+        Me.GroupControl5.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl5.Controls.Add(Me.SimpleButton9)
+        Me.GroupControl5.Controls.Add(Me.SimpleButton10)
+        Me.GroupControl5.Controls.Add(Me.LabelControl15)
+        Me.GroupControl5.Controls.Add(Me.SpinEdit2)
+        Me.GroupControl5.Controls.Add(Me.TextEdit16)
+        Me.GroupControl5.Controls.Add(Me.LabelControl6)
+        Me.GroupControl5.Controls.Add(Me.LabelControl17)
+        Me.GroupControl5.Controls.Add(Me.TextEdit34)
+        Me.GroupControl5.Controls.Add(Me.SimpleButton11)
+        Me.GroupControl5.Controls.Add(Me.TextEdit18)
+        Me.GroupControl5.Controls.Add(Me.LabelControl18)
+        Me.GroupControl5.Location = New System.Drawing.Point(3, 4)
+        Me.GroupControl5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl5.Name = CallerVerifier.GetString2(-1144004115)
+        Me.GroupControl5.Size = New System.Drawing.Size(631, 162)
+        Me.GroupControl5.TabIndex = 577
+        Me.GroupControl5.Text = CallerVerifier.GetString2(-1142033996)
+        Me.SimpleButton9.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.SimpleButton9.Appearance.Options.UseFont = True
+        Me.SimpleButton9.ImageOptions.Image = ImageResources.GetBitmap1045()
+        Me.SimpleButton9.Location = New System.Drawing.Point(9, 57)
+        Me.SimpleButton9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton9.Name = CallerVerifier.GetString2(-1144060421)
+        Me.SimpleButton9.Size = New System.Drawing.Size(147, 34)
         toolTipTitleItem6.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem6.Text = CallerVerifier.GetString2(-1142072787)
         superToolTip6.Items.Add(toolTipTitleItem6)
         superToolTip6.Items.Add(toolTipItem6)
-        GetSimpleButton9().SuperTip = superToolTip6
-        GetSimpleButton9().TabIndex = 637
-        GetSimpleButton9().Text = CallerVerifier.GetString2(-1144024516)
-        GetSimpleButton9().ToolTipTitle = CallerVerifier.GetString2(-1143523764)
-        GetSimpleButton10().ImageOptions.Image = ImageResources.GetBitmap087()
-        GetSimpleButton10().Location = New System.Drawing.Point(307, 62)
-        GetSimpleButton10().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton10().Name = CallerVerifier.GetString2(-1144060657)
-        GetSimpleButton10().Size = New System.Drawing.Size(173, 31)
+        Me.SimpleButton9.SuperTip = superToolTip6
+        Me.SimpleButton9.TabIndex = 637
+        Me.SimpleButton9.Text = CallerVerifier.GetString2(-1144024516)
+        Me.SimpleButton9.ToolTipTitle = CallerVerifier.GetString2(-1143523764)
+        Me.SimpleButton10.ImageOptions.Image = ImageResources.GetBitmap087()
+        Me.SimpleButton10.Location = New System.Drawing.Point(307, 62)
+        Me.SimpleButton10.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton10.Name = CallerVerifier.GetString2(-1144060657)
+        Me.SimpleButton10.Size = New System.Drawing.Size(173, 31)
         toolTipTitleItem7.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem7.Text = CallerVerifier.GetString2(-1143523995)
         superToolTip7.Items.Add(toolTipTitleItem7)
         superToolTip7.Items.Add(toolTipItem7)
-        GetSimpleButton10().SuperTip = superToolTip7
-        GetSimpleButton10().TabIndex = 636
-        GetSimpleButton10().Text = CallerVerifier.GetString2(-1142034622)
-        GetLabelControl15().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl15().Location = New System.Drawing.Point(418, 137)
-        GetLabelControl15().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl15().Name = CallerVerifier.GetString2(-1144058806)
-        GetLabelControl15().Size = New System.Drawing.Size(47, 16)
-        GetLabelControl15().TabIndex = 581
-        GetLabelControl15().Text = CallerVerifier.GetString2(-1144503444)
-        GetSpinEdit2().EditValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit2().Location = New System.Drawing.Point(469, 133)
-        GetSpinEdit2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSpinEdit2().MenuManager = GetBarManager()
-        GetSpinEdit2().Name = CallerVerifier.GetString2(-1142034079)
-        GetSpinEdit2().Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        GetSpinEdit2().Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
-        GetSpinEdit2().Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit2().Size = New System.Drawing.Size(57, 24)
+        Me.SimpleButton10.SuperTip = superToolTip7
+        Me.SimpleButton10.TabIndex = 636
+        Me.SimpleButton10.Text = CallerVerifier.GetString2(-1142034622)
+        Me.LabelControl15.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl15.Location = New System.Drawing.Point(418, 137)
+        Me.LabelControl15.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl15.Name = CallerVerifier.GetString2(-1144058806)
+        Me.LabelControl15.Size = New System.Drawing.Size(47, 16)
+        Me.LabelControl15.TabIndex = 581
+        Me.LabelControl15.Text = CallerVerifier.GetString2(-1144503444)
+        Me.SpinEdit2.EditValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit2.Location = New System.Drawing.Point(469, 133)
+        Me.SpinEdit2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SpinEdit2.MenuManager = Me.BarManager
+        Me.SpinEdit2.Name = CallerVerifier.GetString2(-1142034079)
+        Me.SpinEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.SpinEdit2.Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
+        Me.SpinEdit2.Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit2.Size = New System.Drawing.Size(57, 24)
         toolTipTitleItem8.Text = CallerVerifier.GetString2(-1144102597)
         superToolTip8.Items.Add(toolTipTitleItem8)
         superToolTip8.Items.Add(toolTipItem8)
-        GetSpinEdit2().SuperTip = superToolTip8
-        GetSpinEdit2().TabIndex = 580
-        GetTextEdit16().Location = New System.Drawing.Point(167, 100)
-        GetTextEdit16().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit16().MenuManager = GetBarManager()
-        GetTextEdit16().Name = CallerVerifier.GetString2(-1142034060)
-        GetTextEdit16().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit16().Properties.PasswordChar = "*"c
-        GetTextEdit16().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit16().TabIndex = 15
-        GetLabelControl6().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl6().Location = New System.Drawing.Point(13, 103)
-        GetLabelControl6().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl6().Name = CallerVerifier.GetString2(-1144058742)
-        GetLabelControl6().Size = New System.Drawing.Size(58, 16)
-        GetLabelControl6().TabIndex = 537
-        GetLabelControl6().Text = CallerVerifier.GetString2(-1144134800)
-        GetLabelControl17().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl17().Location = New System.Drawing.Point(13, 135)
-        GetLabelControl17().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl17().Name = CallerVerifier.GetString2(-1144058969)
-        GetLabelControl17().Size = New System.Drawing.Size(55, 16)
-        GetLabelControl17().TabIndex = 553
-        GetLabelControl17().Text = CallerVerifier.GetString2(-1144134847)
-        GetTextEdit34().Location = New System.Drawing.Point(167, 132)
-        GetTextEdit34().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit34().MenuManager = GetBarManager()
-        GetTextEdit34().Name = CallerVerifier.GetString2(-1142034090)
-        GetTextEdit34().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit34().Properties.PasswordChar = "*"c
-        GetTextEdit34().Size = New System.Drawing.Size(244, 22)
-        GetTextEdit34().TabIndex = 17
-        GetSimpleButton11().ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142957581)), System.Drawing.Image)
-        GetSimpleButton11().Location = New System.Drawing.Point(167, 62)
-        GetSimpleButton11().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton11().Name = CallerVerifier.GetString2(-1144004535)
-        GetSimpleButton11().Size = New System.Drawing.Size(133, 31)
-        GetSimpleButton11().TabIndex = 551
-        GetSimpleButton11().Text = CallerVerifier.GetString2(-1142034226)
-        GetSimpleButton11().ToolTip = CallerVerifier.GetString2(-1142034226)
-        GetTextEdit18().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit18().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit18().MenuManager = GetBarManager()
-        GetTextEdit18().Name = CallerVerifier.GetString2(-1142034128)
-        GetTextEdit18().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit18().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit18().TabIndex = 1
-        GetLabelControl18().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl18().Location = New System.Drawing.Point(13, 36)
-        GetLabelControl18().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl18().Name = CallerVerifier.GetString2(-1144226722)
-        GetLabelControl18().Size = New System.Drawing.Size(49, 16)
-        GetLabelControl18().TabIndex = 535
-        GetLabelControl18().Text = CallerVerifier.GetString2(-1142034150)
-        GetXtraTabPage5().Controls.Add(GetGroupControl7())
-        GetXtraTabPage5().Controls.Add(GetGroupControl6())
-        GetXtraTabPage5().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabPage5().Name = CallerVerifier.GetString2(-1142033685)
-        GetXtraTabPage5().Size = New System.Drawing.Size(641, 349)
-        GetXtraTabPage5().Text = CallerVerifier.GetString2(-1142033671)
-        GetGroupControl7().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl7().Controls.Add(GetTextEdit35())
-        GetGroupControl7().Controls.Add(GetTextEdit20())
-        GetGroupControl7().Controls.Add(GetLabelControl16())
-        GetGroupControl7().Controls.Add(GetLabelControl21())
-        GetGroupControl7().Controls.Add(GetSimpleButton12())
-        GetGroupControl7().Location = New System.Drawing.Point(3, 222)
-        GetGroupControl7().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl7().Name = CallerVerifier.GetString2(-1142033674)
-        GetGroupControl7().Size = New System.Drawing.Size(612, 100)
-        GetGroupControl7().TabIndex = 579
-        GetGroupControl7().Text = CallerVerifier.GetString2(-1142033711)
-        GetGroupControl7().Visible = False
-        GetTextEdit35().Location = New System.Drawing.Point(167, 64)
-        GetTextEdit35().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit35().MenuManager = GetBarManager()
-        GetTextEdit35().Name = CallerVerifier.GetString2(-1142033733)
-        GetTextEdit35().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit35().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit35().TabIndex = 23
-        GetTextEdit20().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit20().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit20().MenuManager = GetBarManager()
-        GetTextEdit20().Name = CallerVerifier.GetString2(-1142033788)
-        GetTextEdit20().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit20().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit20().TabIndex = 19
-        GetLabelControl16().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl16().Location = New System.Drawing.Point(14, 68)
-        GetLabelControl16().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl16().Name = CallerVerifier.GetString2(-1144226502)
-        GetLabelControl16().Size = New System.Drawing.Size(134, 16)
-        GetLabelControl16().TabIndex = 571
-        GetLabelControl16().Text = CallerVerifier.GetString2(-1142035014)
-        GetLabelControl21().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl21().Location = New System.Drawing.Point(14, 36)
-        GetLabelControl21().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl21().Name = CallerVerifier.GetString2(-1144226709)
-        GetLabelControl21().Size = New System.Drawing.Size(141, 16)
-        GetLabelControl21().TabIndex = 566
-        GetLabelControl21().Text = CallerVerifier.GetString2(-1142035095)
-        GetSimpleButton12().ImageOptions.Image = ImageResources.GetBitmap001()
-        GetSimpleButton12().Location = New System.Drawing.Point(562, 32)
-        GetSimpleButton12().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton12().Name = CallerVerifier.GetString2(-1142033823)
-        GetSimpleButton12().Size = New System.Drawing.Size(45, 25)
+        Me.SpinEdit2.SuperTip = superToolTip8
+        Me.SpinEdit2.TabIndex = 580
+        Me.TextEdit16.Location = New System.Drawing.Point(167, 100)
+        Me.TextEdit16.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit16.MenuManager = Me.BarManager
+        Me.TextEdit16.Name = CallerVerifier.GetString2(-1142034060)
+        Me.TextEdit16.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit16.Properties.PasswordChar = "*"c
+        Me.TextEdit16.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit16.TabIndex = 15
+        Me.LabelControl6.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl6.Location = New System.Drawing.Point(13, 103)
+        Me.LabelControl6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl6.Name = CallerVerifier.GetString2(-1144058742)
+        Me.LabelControl6.Size = New System.Drawing.Size(58, 16)
+        Me.LabelControl6.TabIndex = 537
+        Me.LabelControl6.Text = CallerVerifier.GetString2(-1144134800)
+        Me.LabelControl17.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl17.Location = New System.Drawing.Point(13, 135)
+        Me.LabelControl17.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl17.Name = CallerVerifier.GetString2(-1144058969)
+        Me.LabelControl17.Size = New System.Drawing.Size(55, 16)
+        Me.LabelControl17.TabIndex = 553
+        Me.LabelControl17.Text = CallerVerifier.GetString2(-1144134847)
+        Me.TextEdit34.Location = New System.Drawing.Point(167, 132)
+        Me.TextEdit34.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit34.MenuManager = Me.BarManager
+        Me.TextEdit34.Name = CallerVerifier.GetString2(-1142034090)
+        Me.TextEdit34.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit34.Properties.PasswordChar = "*"c
+        Me.TextEdit34.Size = New System.Drawing.Size(244, 22)
+        Me.TextEdit34.TabIndex = 17
+        Me.SimpleButton11.ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142957581)), System.Drawing.Image)
+        Me.SimpleButton11.Location = New System.Drawing.Point(167, 62)
+        Me.SimpleButton11.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton11.Name = CallerVerifier.GetString2(-1144004535)
+        Me.SimpleButton11.Size = New System.Drawing.Size(133, 31)
+        Me.SimpleButton11.TabIndex = 551
+        Me.SimpleButton11.Text = CallerVerifier.GetString2(-1142034226)
+        Me.SimpleButton11.ToolTip = CallerVerifier.GetString2(-1142034226)
+        Me.TextEdit18.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit18.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit18.MenuManager = Me.BarManager
+        Me.TextEdit18.Name = CallerVerifier.GetString2(-1142034128)
+        Me.TextEdit18.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit18.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit18.TabIndex = 1
+        Me.LabelControl18.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl18.Location = New System.Drawing.Point(13, 36)
+        Me.LabelControl18.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl18.Name = CallerVerifier.GetString2(-1144226722)
+        Me.LabelControl18.Size = New System.Drawing.Size(49, 16)
+        Me.LabelControl18.TabIndex = 535
+        Me.LabelControl18.Text = CallerVerifier.GetString2(-1142034150)
+        Me.XtraTabPage5.Controls.Add(Me.GroupControl7)
+        Me.XtraTabPage5.Controls.Add(Me.GroupControl6)
+        Me.XtraTabPage5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage5.Name = CallerVerifier.GetString2(-1142033685)
+        Me.XtraTabPage5.Size = New System.Drawing.Size(641, 349)
+        Me.XtraTabPage5.Text = CallerVerifier.GetString2(-1142033671)
+        Me.GroupControl7.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl7.Controls.Add(Me.TextEdit35)
+        Me.GroupControl7.Controls.Add(Me.TextEdit20)
+        Me.GroupControl7.Controls.Add(Me.LabelControl16)
+        Me.GroupControl7.Controls.Add(Me.LabelControl21)
+        Me.GroupControl7.Controls.Add(Me.SimpleButton12)
+        Me.GroupControl7.Location = New System.Drawing.Point(3, 222)
+        Me.GroupControl7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl7.Name = CallerVerifier.GetString2(-1142033674)
+        Me.GroupControl7.Size = New System.Drawing.Size(612, 100)
+        Me.GroupControl7.TabIndex = 579
+        Me.GroupControl7.Text = CallerVerifier.GetString2(-1142033711)
+        Me.GroupControl7.Visible = False
+        Me.TextEdit35.Location = New System.Drawing.Point(167, 64)
+        Me.TextEdit35.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit35.MenuManager = Me.BarManager
+        Me.TextEdit35.Name = CallerVerifier.GetString2(-1142033733)
+        Me.TextEdit35.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit35.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit35.TabIndex = 23
+        Me.TextEdit20.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit20.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit20.MenuManager = Me.BarManager
+        Me.TextEdit20.Name = CallerVerifier.GetString2(-1142033788)
+        Me.TextEdit20.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit20.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit20.TabIndex = 19
+        Me.LabelControl16.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl16.Location = New System.Drawing.Point(14, 68)
+        Me.LabelControl16.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl16.Name = CallerVerifier.GetString2(-1144226502)
+        Me.LabelControl16.Size = New System.Drawing.Size(134, 16)
+        Me.LabelControl16.TabIndex = 571
+        Me.LabelControl16.Text = CallerVerifier.GetString2(-1142035014)
+        Me.LabelControl21.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl21.Location = New System.Drawing.Point(14, 36)
+        Me.LabelControl21.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl21.Name = CallerVerifier.GetString2(-1144226709)
+        Me.LabelControl21.Size = New System.Drawing.Size(141, 16)
+        Me.LabelControl21.TabIndex = 566
+        Me.LabelControl21.Text = CallerVerifier.GetString2(-1142035095)
+        Me.SimpleButton12.ImageOptions.Image = ImageResources.GetBitmap001()
+        Me.SimpleButton12.Location = New System.Drawing.Point(562, 32)
+        Me.SimpleButton12.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton12.Name = CallerVerifier.GetString2(-1142033823)
+        Me.SimpleButton12.Size = New System.Drawing.Size(45, 25)
         toolTipTitleItem9.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem9.Text = CallerVerifier.GetString2(-1142035084)
         superToolTip9.Items.Add(toolTipTitleItem9)
         superToolTip9.Items.Add(toolTipItem9)
-        GetSimpleButton12().SuperTip = superToolTip9
-        GetSimpleButton12().TabIndex = 573
-        GetSimpleButton12().ToolTipTitle = CallerVerifier.GetString2(-1142034884)
-        GetGroupControl6().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl6().Controls.Add(GetSimpleButton13())
-        GetGroupControl6().Controls.Add(GetSimpleButton14())
-        GetGroupControl6().Controls.Add(GetTextEdit36())
-        GetGroupControl6().Controls.Add(GetLabelControl22())
-        GetGroupControl6().Controls.Add(GetSimpleButton15())
-        GetGroupControl6().Controls.Add(GetSimpleButton16())
-        GetGroupControl6().Controls.Add(LabelControl23)
-        GetGroupControl6().Controls.Add(GetSpinEdit3())
-        GetGroupControl6().Controls.Add(GetTextEdit37())
-        GetGroupControl6().Controls.Add(LabelControl24)
-        GetGroupControl6().Controls.Add(GetLabelControl25())
-        GetGroupControl6().Controls.Add(GetTextEdit38())
-        GetGroupControl6().Controls.Add(GetSimpleButton17())
-        GetGroupControl6().Controls.Add(GetTextEdit39())
-        GetGroupControl6().Controls.Add(GetLabelControl19())
-        GetGroupControl6().Location = New System.Drawing.Point(3, 4)
-        GetGroupControl6().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl6().Name = CallerVerifier.GetString2(-1144102805)
-        GetGroupControl6().Size = New System.Drawing.Size(612, 210)
-        GetGroupControl6().TabIndex = 578
-        GetGroupControl6().Text = CallerVerifier.GetString2(-1142033854)
-        GetSimpleButton13().ImageOptions.Image = ImageResources.BitmapResource053()
-        GetSimpleButton13().ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
-        GetSimpleButton13().Location = New System.Drawing.Point(131, 162)
-        GetSimpleButton13().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton13().Name = CallerVerifier.GetString2(-1144226741)
-        GetSimpleButton13().Size = New System.Drawing.Size(29, 25)
-        GetSimpleButton13().TabIndex = 641
-        GetSimpleButton13().TabStop = False
-        GetSimpleButton13().Text = CallerVerifier.GetString2(-1144102403)
-        GetSimpleButton14().ImageOptions.Image = ImageResources.BitmapResource053()
-        GetSimpleButton14().ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
-        GetSimpleButton14().Location = New System.Drawing.Point(131, 133)
-        GetSimpleButton14().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton14().Name = CallerVerifier.GetString2(-1144241669)
-        GetSimpleButton14().Size = New System.Drawing.Size(29, 25)
-        GetSimpleButton14().TabIndex = 640
-        GetSimpleButton14().TabStop = False
-        GetSimpleButton14().Text = CallerVerifier.GetString2(-1144102403)
-        GetTextEdit36().Location = New System.Drawing.Point(167, 64)
-        GetTextEdit36().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit36().MenuManager = GetBarManager()
-        GetTextEdit36().Name = CallerVerifier.GetString2(-1142033857)
-        GetTextEdit36().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit36().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit36().TabIndex = 638
-        GetLabelControl22().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl22().Location = New System.Drawing.Point(13, 68)
-        GetLabelControl22().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl22().Name = CallerVerifier.GetString2(-1144233310)
-        GetLabelControl22().Size = New System.Drawing.Size(56, 16)
-        GetLabelControl22().TabIndex = 639
-        GetLabelControl22().Text = CallerVerifier.GetString2(-1142033914)
-        GetSimpleButton15().Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetSimpleButton15().Appearance.Options.UseFont = True
-        GetSimpleButton15().ImageOptions.Image = ImageResources.GetBitmap1045()
-        GetSimpleButton15().Location = New System.Drawing.Point(9, 91)
-        GetSimpleButton15().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton15().Name = CallerVerifier.GetString2(-1144061177)
-        GetSimpleButton15().Size = New System.Drawing.Size(147, 34)
+        Me.SimpleButton12.SuperTip = superToolTip9
+        Me.SimpleButton12.TabIndex = 573
+        Me.SimpleButton12.ToolTipTitle = CallerVerifier.GetString2(-1142034884)
+        Me.GroupControl6.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl6.Controls.Add(Me.SimpleButton13)
+        Me.GroupControl6.Controls.Add(Me.SimpleButton14)
+        Me.GroupControl6.Controls.Add(Me.TextEdit36)
+        Me.GroupControl6.Controls.Add(Me.LabelControl22)
+        Me.GroupControl6.Controls.Add(Me.SimpleButton15)
+        Me.GroupControl6.Controls.Add(Me.SimpleButton16)
+        Me.GroupControl6.Controls.Add(LabelControl23)
+        Me.GroupControl6.Controls.Add(Me.SpinEdit3)
+        Me.GroupControl6.Controls.Add(Me.TextEdit37)
+        Me.GroupControl6.Controls.Add(LabelControl24)
+        Me.GroupControl6.Controls.Add(Me.LabelControl25)
+        Me.GroupControl6.Controls.Add(Me.TextEdit38)
+        Me.GroupControl6.Controls.Add(Me.SimpleButton17)
+        Me.GroupControl6.Controls.Add(Me.TextEdit39)
+        Me.GroupControl6.Controls.Add(Me.LabelControl19)
+        Me.GroupControl6.Location = New System.Drawing.Point(3, 4)
+        Me.GroupControl6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl6.Name = CallerVerifier.GetString2(-1144102805)
+        Me.GroupControl6.Size = New System.Drawing.Size(612, 210)
+        Me.GroupControl6.TabIndex = 578
+        Me.GroupControl6.Text = CallerVerifier.GetString2(-1142033854)
+        Me.SimpleButton13.ImageOptions.Image = ImageResources.BitmapResource053()
+        Me.SimpleButton13.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.SimpleButton13.Location = New System.Drawing.Point(131, 162)
+        Me.SimpleButton13.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton13.Name = CallerVerifier.GetString2(-1144226741)
+        Me.SimpleButton13.Size = New System.Drawing.Size(29, 25)
+        Me.SimpleButton13.TabIndex = 641
+        Me.SimpleButton13.TabStop = False
+        Me.SimpleButton13.Text = CallerVerifier.GetString2(-1144102403)
+        Me.SimpleButton14.ImageOptions.Image = ImageResources.BitmapResource053()
+        Me.SimpleButton14.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.SimpleButton14.Location = New System.Drawing.Point(131, 133)
+        Me.SimpleButton14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton14.Name = CallerVerifier.GetString2(-1144241669)
+        Me.SimpleButton14.Size = New System.Drawing.Size(29, 25)
+        Me.SimpleButton14.TabIndex = 640
+        Me.SimpleButton14.TabStop = False
+        Me.SimpleButton14.Text = CallerVerifier.GetString2(-1144102403)
+        Me.TextEdit36.Location = New System.Drawing.Point(167, 64)
+        Me.TextEdit36.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit36.MenuManager = Me.BarManager
+        Me.TextEdit36.Name = CallerVerifier.GetString2(-1142033857)
+        Me.TextEdit36.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit36.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit36.TabIndex = 638
+        Me.LabelControl22.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl22.Location = New System.Drawing.Point(13, 68)
+        Me.LabelControl22.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl22.Name = CallerVerifier.GetString2(-1144233310)
+        Me.LabelControl22.Size = New System.Drawing.Size(56, 16)
+        Me.LabelControl22.TabIndex = 639
+        Me.LabelControl22.Text = CallerVerifier.GetString2(-1142033914)
+        Me.SimpleButton15.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.SimpleButton15.Appearance.Options.UseFont = True
+        Me.SimpleButton15.ImageOptions.Image = ImageResources.GetBitmap1045()
+        Me.SimpleButton15.Location = New System.Drawing.Point(9, 91)
+        Me.SimpleButton15.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton15.Name = CallerVerifier.GetString2(-1144061177)
+        Me.SimpleButton15.Size = New System.Drawing.Size(147, 34)
         toolTipTitleItem10.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem10.Text = CallerVerifier.GetString2(-1142072787)
         superToolTip10.Items.Add(toolTipTitleItem10)
         superToolTip10.Items.Add(toolTipItem10)
-        GetSimpleButton15().SuperTip = superToolTip10
-        GetSimpleButton15().TabIndex = 637
-        GetSimpleButton15().Text = CallerVerifier.GetString2(-1144024516)
-        GetSimpleButton15().ToolTipTitle = CallerVerifier.GetString2(-1143523764)
-        GetSimpleButton16().ImageOptions.Image = ImageResources.GetBitmap087()
-        GetSimpleButton16().Location = New System.Drawing.Point(353, 96)
-        GetSimpleButton16().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton16().Name = CallerVerifier.GetString2(-1144242091)
-        GetSimpleButton16().Size = New System.Drawing.Size(173, 31)
+        Me.SimpleButton15.SuperTip = superToolTip10
+        Me.SimpleButton15.TabIndex = 637
+        Me.SimpleButton15.Text = CallerVerifier.GetString2(-1144024516)
+        Me.SimpleButton15.ToolTipTitle = CallerVerifier.GetString2(-1143523764)
+        Me.SimpleButton16.ImageOptions.Image = ImageResources.GetBitmap087()
+        Me.SimpleButton16.Location = New System.Drawing.Point(353, 96)
+        Me.SimpleButton16.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton16.Name = CallerVerifier.GetString2(-1144242091)
+        Me.SimpleButton16.Size = New System.Drawing.Size(173, 31)
         toolTipTitleItem11.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem11.Text = CallerVerifier.GetString2(-1143523995)
         superToolTip11.Items.Add(toolTipTitleItem11)
         superToolTip11.Items.Add(toolTipItem11)
-        GetSimpleButton16().SuperTip = superToolTip11
-        GetSimpleButton16().TabIndex = 636
-        GetSimpleButton16().Text = CallerVerifier.GetString2(-1142034622)
+        Me.SimpleButton16.SuperTip = superToolTip11
+        Me.SimpleButton16.TabIndex = 636
+        Me.SimpleButton16.Text = CallerVerifier.GetString2(-1142034622)
         LabelControl23.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl23.Location = New System.Drawing.Point(498, 171)
         LabelControl23.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -892,28 +892,28 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl23.Size = New System.Drawing.Size(47, 16)
         LabelControl23.TabIndex = 581
         LabelControl23.Text = CallerVerifier.GetString2(-1144503444)
-        GetSpinEdit3().EditValue = New Decimal(New Integer() {140, 0, 0, 0})
-        GetSpinEdit3().Location = New System.Drawing.Point(549, 167)
-        GetSpinEdit3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSpinEdit3().MenuManager = GetBarManager()
-        GetSpinEdit3().Name = CallerVerifier.GetString2(-1142033898)
-        GetSpinEdit3().Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        GetSpinEdit3().Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
-        GetSpinEdit3().Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit3().Size = New System.Drawing.Size(57, 24)
+        Me.SpinEdit3.EditValue = New Decimal(New Integer() {140, 0, 0, 0})
+        Me.SpinEdit3.Location = New System.Drawing.Point(549, 167)
+        Me.SpinEdit3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SpinEdit3.MenuManager = Me.BarManager
+        Me.SpinEdit3.Name = CallerVerifier.GetString2(-1142033898)
+        Me.SpinEdit3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.SpinEdit3.Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
+        Me.SpinEdit3.Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit3.Size = New System.Drawing.Size(57, 24)
         toolTipTitleItem12.Text = CallerVerifier.GetString2(-1144102597)
         superToolTip12.Items.Add(toolTipTitleItem12)
         superToolTip12.Items.Add(toolTipItem12)
-        GetSpinEdit3().SuperTip = superToolTip12
-        GetSpinEdit3().TabIndex = 580
-        GetTextEdit37().Location = New System.Drawing.Point(167, 134)
-        GetTextEdit37().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit37().MenuManager = GetBarManager()
-        GetTextEdit37().Name = CallerVerifier.GetString2(-1142033409)
-        GetTextEdit37().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit37().Properties.PasswordChar = "*"c
-        GetTextEdit37().Size = New System.Drawing.Size(440, 22)
-        GetTextEdit37().TabIndex = 15
+        Me.SpinEdit3.SuperTip = superToolTip12
+        Me.SpinEdit3.TabIndex = 580
+        Me.TextEdit37.Location = New System.Drawing.Point(167, 134)
+        Me.TextEdit37.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit37.MenuManager = Me.BarManager
+        Me.TextEdit37.Name = CallerVerifier.GetString2(-1142033409)
+        Me.TextEdit37.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit37.Properties.PasswordChar = "*"c
+        Me.TextEdit37.Size = New System.Drawing.Size(440, 22)
+        Me.TextEdit37.TabIndex = 15
         LabelControl24.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl24.Location = New System.Drawing.Point(13, 138)
         LabelControl24.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -921,86 +921,86 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl24.Size = New System.Drawing.Size(47, 16)
         LabelControl24.TabIndex = 537
         LabelControl24.Text = CallerVerifier.GetString2(-1142033465)
-        GetLabelControl25().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl25().Location = New System.Drawing.Point(13, 170)
-        GetLabelControl25().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl25().Name = CallerVerifier.GetString2(-1144236224)
-        GetLabelControl25().Size = New System.Drawing.Size(73, 16)
-        GetLabelControl25().TabIndex = 553
-        GetLabelControl25().Text = CallerVerifier.GetString2(-1142033449)
-        GetTextEdit38().Location = New System.Drawing.Point(167, 166)
-        GetTextEdit38().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit38().MenuManager = GetBarManager()
-        GetTextEdit38().Name = CallerVerifier.GetString2(-1142033477)
-        GetTextEdit38().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit38().Properties.PasswordChar = "*"c
-        GetTextEdit38().Size = New System.Drawing.Size(324, 22)
-        GetTextEdit38().TabIndex = 17
-        GetSimpleButton17().ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142957812)), System.Drawing.Image)
-        GetSimpleButton17().Location = New System.Drawing.Point(167, 96)
-        GetSimpleButton17().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton17().Name = CallerVerifier.GetString2(-1144241971)
-        GetSimpleButton17().Size = New System.Drawing.Size(180, 31)
-        GetSimpleButton17().TabIndex = 551
-        GetSimpleButton17().Text = CallerVerifier.GetString2(-1142034226)
-        GetSimpleButton17().ToolTip = CallerVerifier.GetString2(-1142034226)
-        GetTextEdit39().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit39().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit39().MenuManager = GetBarManager()
-        GetTextEdit39().Name = CallerVerifier.GetString2(-1142033529)
-        GetTextEdit39().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit39().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit39().TabIndex = 1
-        GetLabelControl19().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl19().Location = New System.Drawing.Point(13, 36)
-        GetLabelControl19().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl19().Name = CallerVerifier.GetString2(-1144232486)
-        GetLabelControl19().Size = New System.Drawing.Size(49, 16)
-        GetLabelControl19().TabIndex = 535
-        GetLabelControl19().Text = CallerVerifier.GetString2(-1142034150)
-        GetXtraTabPage6().Controls.Add(GetGroupControl8())
-        GetXtraTabPage6().Controls.Add(GetGroupControl9())
-        GetXtraTabPage6().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabPage6().Name = CallerVerifier.GetString2(-1142033553)
-        GetXtraTabPage6().Size = New System.Drawing.Size(641, 349)
-        GetXtraTabPage6().Text = CallerVerifier.GetString2(-1142033539)
-        GetGroupControl8().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl8().Controls.Add(GetTextEdit40())
-        GetGroupControl8().Controls.Add(GetTextEdit26())
-        GetGroupControl8().Controls.Add(GetLabelControl20())
-        GetGroupControl8().Controls.Add(LabelControl27)
-        GetGroupControl8().Controls.Add(GetSimpleButton18())
-        GetGroupControl8().Controls.Add(GetTextEdit41())
-        GetGroupControl8().Controls.Add(LabelControl28)
-        GetGroupControl8().Controls.Add(GetTextEdit42())
-        GetGroupControl8().Location = New System.Drawing.Point(6, 182)
-        GetGroupControl8().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl8().Name = CallerVerifier.GetString2(-1142033590)
-        GetGroupControl8().Size = New System.Drawing.Size(631, 134)
-        GetGroupControl8().TabIndex = 578
-        GetGroupControl8().Text = CallerVerifier.GetString2(-1142033579)
-        GetGroupControl8().Visible = False
-        GetTextEdit40().Location = New System.Drawing.Point(167, 96)
-        GetTextEdit40().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit40().MenuManager = GetBarManager()
-        GetTextEdit40().Name = CallerVerifier.GetString2(-1142033601)
-        GetTextEdit40().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit40().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit40().TabIndex = 23
-        GetTextEdit26().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit26().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit26().MenuManager = GetBarManager()
-        GetTextEdit26().Name = CallerVerifier.GetString2(-1142033644)
-        GetTextEdit26().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit26().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit26().TabIndex = 19
-        GetLabelControl20().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl20().Location = New System.Drawing.Point(14, 100)
-        GetLabelControl20().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl20().Name = CallerVerifier.GetString2(-1144232473)
-        GetLabelControl20().Size = New System.Drawing.Size(134, 16)
-        GetLabelControl20().TabIndex = 571
-        GetLabelControl20().Text = CallerVerifier.GetString2(-1142035014)
+        Me.LabelControl25.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl25.Location = New System.Drawing.Point(13, 170)
+        Me.LabelControl25.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl25.Name = CallerVerifier.GetString2(-1144236224)
+        Me.LabelControl25.Size = New System.Drawing.Size(73, 16)
+        Me.LabelControl25.TabIndex = 553
+        Me.LabelControl25.Text = CallerVerifier.GetString2(-1142033449)
+        Me.TextEdit38.Location = New System.Drawing.Point(167, 166)
+        Me.TextEdit38.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit38.MenuManager = Me.BarManager
+        Me.TextEdit38.Name = CallerVerifier.GetString2(-1142033477)
+        Me.TextEdit38.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit38.Properties.PasswordChar = "*"c
+        Me.TextEdit38.Size = New System.Drawing.Size(324, 22)
+        Me.TextEdit38.TabIndex = 17
+        Me.SimpleButton17.ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142957812)), System.Drawing.Image)
+        Me.SimpleButton17.Location = New System.Drawing.Point(167, 96)
+        Me.SimpleButton17.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton17.Name = CallerVerifier.GetString2(-1144241971)
+        Me.SimpleButton17.Size = New System.Drawing.Size(180, 31)
+        Me.SimpleButton17.TabIndex = 551
+        Me.SimpleButton17.Text = CallerVerifier.GetString2(-1142034226)
+        Me.SimpleButton17.ToolTip = CallerVerifier.GetString2(-1142034226)
+        Me.TextEdit39.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit39.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit39.MenuManager = Me.BarManager
+        Me.TextEdit39.Name = CallerVerifier.GetString2(-1142033529)
+        Me.TextEdit39.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit39.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit39.TabIndex = 1
+        Me.LabelControl19.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl19.Location = New System.Drawing.Point(13, 36)
+        Me.LabelControl19.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl19.Name = CallerVerifier.GetString2(-1144232486)
+        Me.LabelControl19.Size = New System.Drawing.Size(49, 16)
+        Me.LabelControl19.TabIndex = 535
+        Me.LabelControl19.Text = CallerVerifier.GetString2(-1142034150)
+        Me.XtraTabPage6.Controls.Add(Me.GroupControl8)
+        Me.XtraTabPage6.Controls.Add(Me.GroupControl9)
+        Me.XtraTabPage6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage6.Name = CallerVerifier.GetString2(-1142033553)
+        Me.XtraTabPage6.Size = New System.Drawing.Size(641, 349)
+        Me.XtraTabPage6.Text = CallerVerifier.GetString2(-1142033539)
+        Me.GroupControl8.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl8.Controls.Add(Me.TextEdit40)
+        Me.GroupControl8.Controls.Add(Me.TextEdit26)
+        Me.GroupControl8.Controls.Add(Me.LabelControl20)
+        Me.GroupControl8.Controls.Add(LabelControl27)
+        Me.GroupControl8.Controls.Add(Me.SimpleButton18)
+        Me.GroupControl8.Controls.Add(Me.TextEdit41)
+        Me.GroupControl8.Controls.Add(LabelControl28)
+        Me.GroupControl8.Controls.Add(Me.TextEdit42)
+        Me.GroupControl8.Location = New System.Drawing.Point(6, 182)
+        Me.GroupControl8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl8.Name = CallerVerifier.GetString2(-1142033590)
+        Me.GroupControl8.Size = New System.Drawing.Size(631, 134)
+        Me.GroupControl8.TabIndex = 578
+        Me.GroupControl8.Text = CallerVerifier.GetString2(-1142033579)
+        Me.GroupControl8.Visible = False
+        Me.TextEdit40.Location = New System.Drawing.Point(167, 96)
+        Me.TextEdit40.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit40.MenuManager = Me.BarManager
+        Me.TextEdit40.Name = CallerVerifier.GetString2(-1142033601)
+        Me.TextEdit40.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit40.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit40.TabIndex = 23
+        Me.TextEdit26.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit26.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit26.MenuManager = Me.BarManager
+        Me.TextEdit26.Name = CallerVerifier.GetString2(-1142033644)
+        Me.TextEdit26.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit26.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit26.TabIndex = 19
+        Me.LabelControl20.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl20.Location = New System.Drawing.Point(14, 100)
+        Me.LabelControl20.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl20.Name = CallerVerifier.GetString2(-1144232473)
+        Me.LabelControl20.Size = New System.Drawing.Size(134, 16)
+        Me.LabelControl20.TabIndex = 571
+        Me.LabelControl20.Text = CallerVerifier.GetString2(-1142035014)
         LabelControl27.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl27.Location = New System.Drawing.Point(14, 36)
         LabelControl27.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -1008,25 +1008,25 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl27.Size = New System.Drawing.Size(141, 16)
         LabelControl27.TabIndex = 566
         LabelControl27.Text = CallerVerifier.GetString2(-1142035095)
-        GetSimpleButton18().ImageOptions.Image = ImageResources.GetBitmap001()
-        GetSimpleButton18().Location = New System.Drawing.Point(562, 32)
-        GetSimpleButton18().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton18().Name = CallerVerifier.GetString2(-1144226688)
-        GetSimpleButton18().Size = New System.Drawing.Size(45, 25)
+        Me.SimpleButton18.ImageOptions.Image = ImageResources.GetBitmap001()
+        Me.SimpleButton18.Location = New System.Drawing.Point(562, 32)
+        Me.SimpleButton18.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton18.Name = CallerVerifier.GetString2(-1144226688)
+        Me.SimpleButton18.Size = New System.Drawing.Size(45, 25)
         toolTipTitleItem13.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem13.Text = CallerVerifier.GetString2(-1142035084)
         superToolTip13.Items.Add(toolTipTitleItem13)
         superToolTip13.Items.Add(toolTipItem13)
-        GetSimpleButton18().SuperTip = superToolTip13
-        GetSimpleButton18().TabIndex = 573
-        GetSimpleButton18().ToolTipTitle = CallerVerifier.GetString2(-1142034884)
-        GetTextEdit41().Location = New System.Drawing.Point(372, 96)
-        GetTextEdit41().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit41().MenuManager = GetBarManager()
-        GetTextEdit41().Name = CallerVerifier.GetString2(-1142033207)
-        GetTextEdit41().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit41().Size = New System.Drawing.Size(180, 22)
-        GetTextEdit41().TabIndex = 25
+        Me.SimpleButton18.SuperTip = superToolTip13
+        Me.SimpleButton18.TabIndex = 573
+        Me.SimpleButton18.ToolTipTitle = CallerVerifier.GetString2(-1142034884)
+        Me.TextEdit41.Location = New System.Drawing.Point(372, 96)
+        Me.TextEdit41.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit41.MenuManager = Me.BarManager
+        Me.TextEdit41.Name = CallerVerifier.GetString2(-1142033207)
+        Me.TextEdit41.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit41.Size = New System.Drawing.Size(180, 22)
+        Me.TextEdit41.TabIndex = 25
         LabelControl28.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl28.Location = New System.Drawing.Point(14, 68)
         LabelControl28.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -1034,58 +1034,58 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl28.Size = New System.Drawing.Size(146, 16)
         LabelControl28.TabIndex = 568
         LabelControl28.Text = CallerVerifier.GetString2(-1142034442)
-        GetTextEdit42().Location = New System.Drawing.Point(167, 64)
-        GetTextEdit42().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit42().MenuManager = GetBarManager()
-        GetTextEdit42().Name = CallerVerifier.GetString2(-1142033243)
-        GetTextEdit42().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit42().Size = New System.Drawing.Size(385, 22)
-        GetTextEdit42().TabIndex = 21
-        GetGroupControl9().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl9().Controls.Add(GetSimpleButton19())
-        GetGroupControl9().Controls.Add(GetSimpleButton20())
-        GetGroupControl9().Controls.Add(LabelControl29)
-        GetGroupControl9().Controls.Add(GetSpinEdit4())
-        GetGroupControl9().Controls.Add(GetTextEdit43())
-        GetGroupControl9().Controls.Add(GetLabelControl30())
-        GetGroupControl9().Controls.Add(GetLabelControl31())
-        GetGroupControl9().Controls.Add(GetTextEdit44())
-        GetGroupControl9().Controls.Add(GetSimpleButton21())
-        GetGroupControl9().Controls.Add(GetTextEdit45())
-        GetGroupControl9().Controls.Add(GetLabelControl32())
-        GetGroupControl9().Location = New System.Drawing.Point(3, 4)
-        GetGroupControl9().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl9().Name = CallerVerifier.GetString2(-1144240490)
-        GetGroupControl9().Size = New System.Drawing.Size(631, 171)
-        GetGroupControl9().TabIndex = 577
-        GetGroupControl9().Text = CallerVerifier.GetString2(-1142033255)
-        GetSimpleButton19().Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        GetSimpleButton19().Appearance.Options.UseFont = True
-        GetSimpleButton19().ImageOptions.Image = ImageResources.GetBitmap1045()
-        GetSimpleButton19().Location = New System.Drawing.Point(9, 59)
-        GetSimpleButton19().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton19().Name = CallerVerifier.GetString2(-1144226812)
-        GetSimpleButton19().Size = New System.Drawing.Size(147, 34)
+        Me.TextEdit42.Location = New System.Drawing.Point(167, 64)
+        Me.TextEdit42.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit42.MenuManager = Me.BarManager
+        Me.TextEdit42.Name = CallerVerifier.GetString2(-1142033243)
+        Me.TextEdit42.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit42.Size = New System.Drawing.Size(385, 22)
+        Me.TextEdit42.TabIndex = 21
+        Me.GroupControl9.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl9.Controls.Add(Me.SimpleButton19)
+        Me.GroupControl9.Controls.Add(Me.SimpleButton20)
+        Me.GroupControl9.Controls.Add(LabelControl29)
+        Me.GroupControl9.Controls.Add(Me.SpinEdit4)
+        Me.GroupControl9.Controls.Add(Me.TextEdit43)
+        Me.GroupControl9.Controls.Add(Me.LabelControl30)
+        Me.GroupControl9.Controls.Add(Me.LabelControl31)
+        Me.GroupControl9.Controls.Add(Me.TextEdit44)
+        Me.GroupControl9.Controls.Add(Me.SimpleButton21)
+        Me.GroupControl9.Controls.Add(Me.TextEdit45)
+        Me.GroupControl9.Controls.Add(Me.LabelControl32)
+        Me.GroupControl9.Location = New System.Drawing.Point(3, 4)
+        Me.GroupControl9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl9.Name = CallerVerifier.GetString2(-1144240490)
+        Me.GroupControl9.Size = New System.Drawing.Size(631, 171)
+        Me.GroupControl9.TabIndex = 577
+        Me.GroupControl9.Text = CallerVerifier.GetString2(-1142033255)
+        Me.SimpleButton19.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.SimpleButton19.Appearance.Options.UseFont = True
+        Me.SimpleButton19.ImageOptions.Image = ImageResources.GetBitmap1045()
+        Me.SimpleButton19.Location = New System.Drawing.Point(9, 59)
+        Me.SimpleButton19.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton19.Name = CallerVerifier.GetString2(-1144226812)
+        Me.SimpleButton19.Size = New System.Drawing.Size(147, 34)
         toolTipTitleItem14.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem14.Text = CallerVerifier.GetString2(-1142072787)
         superToolTip14.Items.Add(toolTipTitleItem14)
         superToolTip14.Items.Add(toolTipItem14)
-        GetSimpleButton19().SuperTip = superToolTip14
-        GetSimpleButton19().TabIndex = 637
-        GetSimpleButton19().Text = CallerVerifier.GetString2(-1144024516)
-        GetSimpleButton19().ToolTipTitle = CallerVerifier.GetString2(-1143523764)
-        GetSimpleButton20().ImageOptions.Image = ImageResources.GetBitmap087()
-        GetSimpleButton20().Location = New System.Drawing.Point(353, 64)
-        GetSimpleButton20().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton20().Name = CallerVerifier.GetString2(-1144237069)
-        GetSimpleButton20().Size = New System.Drawing.Size(173, 31)
+        Me.SimpleButton19.SuperTip = superToolTip14
+        Me.SimpleButton19.TabIndex = 637
+        Me.SimpleButton19.Text = CallerVerifier.GetString2(-1144024516)
+        Me.SimpleButton19.ToolTipTitle = CallerVerifier.GetString2(-1143523764)
+        Me.SimpleButton20.ImageOptions.Image = ImageResources.GetBitmap087()
+        Me.SimpleButton20.Location = New System.Drawing.Point(353, 64)
+        Me.SimpleButton20.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton20.Name = CallerVerifier.GetString2(-1144237069)
+        Me.SimpleButton20.Size = New System.Drawing.Size(173, 31)
         toolTipTitleItem15.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem15.Text = CallerVerifier.GetString2(-1143523995)
         superToolTip15.Items.Add(toolTipTitleItem15)
         superToolTip15.Items.Add(toolTipItem15)
-        GetSimpleButton20().SuperTip = superToolTip15
-        GetSimpleButton20().TabIndex = 636
-        GetSimpleButton20().Text = CallerVerifier.GetString2(-1142034622)
+        Me.SimpleButton20.SuperTip = superToolTip15
+        Me.SimpleButton20.TabIndex = 636
+        Me.SimpleButton20.Text = CallerVerifier.GetString2(-1142034622)
         LabelControl29.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
         LabelControl29.Location = New System.Drawing.Point(418, 139)
         LabelControl29.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -1093,279 +1093,279 @@ Partial Public NotInheritable Class PaymentSettingsForm
         LabelControl29.Size = New System.Drawing.Size(47, 16)
         LabelControl29.TabIndex = 581
         LabelControl29.Text = CallerVerifier.GetString2(-1144503444)
-        GetSpinEdit4().EditValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit4().Location = New System.Drawing.Point(469, 135)
-        GetSpinEdit4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSpinEdit4().MenuManager = GetBarManager()
-        GetSpinEdit4().Name = CallerVerifier.GetString2(-1142033290)
-        GetSpinEdit4().Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        GetSpinEdit4().Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
-        GetSpinEdit4().Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
-        GetSpinEdit4().Size = New System.Drawing.Size(57, 24)
+        Me.SpinEdit4.EditValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit4.Location = New System.Drawing.Point(469, 135)
+        Me.SpinEdit4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SpinEdit4.MenuManager = Me.BarManager
+        Me.SpinEdit4.Name = CallerVerifier.GetString2(-1142033290)
+        Me.SpinEdit4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.SpinEdit4.Properties.MaskSettings.Set(CallerVerifier.GetString2(-1144058925), CallerVerifier.GetString2(-1144227077))
+        Me.SpinEdit4.Properties.MaxValue = New Decimal(New Integer() {180, 0, 0, 0})
+        Me.SpinEdit4.Size = New System.Drawing.Size(57, 24)
         toolTipTitleItem16.Text = CallerVerifier.GetString2(-1144102597)
         superToolTip16.Items.Add(toolTipTitleItem16)
         superToolTip16.Items.Add(toolTipItem16)
-        GetSpinEdit4().SuperTip = superToolTip16
-        GetSpinEdit4().TabIndex = 580
-        GetTextEdit43().Location = New System.Drawing.Point(167, 102)
-        GetTextEdit43().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit43().MenuManager = GetBarManager()
-        GetTextEdit43().Name = CallerVerifier.GetString2(-1142033313)
-        GetTextEdit43().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit43().Properties.PasswordChar = "*"c
-        GetTextEdit43().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit43().TabIndex = 15
-        GetLabelControl30().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl30().Location = New System.Drawing.Point(13, 106)
-        GetLabelControl30().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl30().Name = CallerVerifier.GetString2(-1144250334)
-        GetLabelControl30().Size = New System.Drawing.Size(58, 16)
-        GetLabelControl30().TabIndex = 537
-        GetLabelControl30().Text = CallerVerifier.GetString2(-1144134800)
-        GetLabelControl31().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl31().Location = New System.Drawing.Point(13, 138)
-        GetLabelControl31().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl31().Name = CallerVerifier.GetString2(-1144240917)
-        GetLabelControl31().Size = New System.Drawing.Size(55, 16)
-        GetLabelControl31().TabIndex = 553
-        GetLabelControl31().Text = CallerVerifier.GetString2(-1144134847)
-        GetTextEdit44().Location = New System.Drawing.Point(167, 134)
-        GetTextEdit44().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit44().MenuManager = GetBarManager()
-        GetTextEdit44().Name = CallerVerifier.GetString2(-1142033345)
-        GetTextEdit44().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit44().Properties.PasswordChar = "*"c
-        GetTextEdit44().Size = New System.Drawing.Size(225, 22)
-        GetTextEdit44().TabIndex = 17
-        GetSimpleButton21().ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1143034530)), System.Drawing.Image)
-        GetSimpleButton21().Location = New System.Drawing.Point(167, 64)
-        GetSimpleButton21().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton21().Name = CallerVerifier.GetString2(-1144237479)
-        GetSimpleButton21().Size = New System.Drawing.Size(180, 31)
-        GetSimpleButton21().TabIndex = 551
-        GetSimpleButton21().Text = CallerVerifier.GetString2(-1142034226)
-        GetSimpleButton21().ToolTip = CallerVerifier.GetString2(-1142034226)
-        GetTextEdit45().Location = New System.Drawing.Point(167, 32)
-        GetTextEdit45().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit45().MenuManager = GetBarManager()
-        GetTextEdit45().Name = CallerVerifier.GetString2(-1142033377)
-        GetTextEdit45().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit45().Size = New System.Drawing.Size(359, 22)
-        GetTextEdit45().TabIndex = 1
-        GetLabelControl32().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl32().Location = New System.Drawing.Point(13, 36)
-        GetLabelControl32().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl32().Name = CallerVerifier.GetString2(-1144240390)
-        GetLabelControl32().Size = New System.Drawing.Size(49, 16)
-        GetLabelControl32().TabIndex = 535
-        GetLabelControl32().Text = CallerVerifier.GetString2(-1142034150)
-        GetXtraTabPage1().Controls.Add(GetGroupControl1())
-        GetXtraTabPage1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabPage1().Name = CallerVerifier.GetString2(-1142032921)
-        GetXtraTabPage1().Size = New System.Drawing.Size(641, 349)
-        GetXtraTabPage1().Text = CallerVerifier.GetString2(-1144183775)
-        GetGroupControl1().Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
-        GetGroupControl1().Controls.Add(GetSimpleButton1())
-        GetGroupControl1().Controls.Add(GetSimpleButton2())
-        GetGroupControl1().Controls.Add(GetLabelControl26())
-        GetGroupControl1().Controls.Add(GetSimpleButton3())
-        GetGroupControl1().Controls.Add(GetTextEdit1())
-        GetGroupControl1().Controls.Add(GetTextEdit2())
-        GetGroupControl1().Controls.Add(GetLabelControl2())
-        GetGroupControl1().Controls.Add(GetTextEdit3())
-        GetGroupControl1().Controls.Add(GetLabelControl3())
-        GetGroupControl1().Controls.Add(GetTextEdit4())
-        GetGroupControl1().Controls.Add(GetLabelControl4())
-        GetGroupControl1().Location = New System.Drawing.Point(3, 4)
-        GetGroupControl1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetGroupControl1().Name = CallerVerifier.GetString2(-1143189459)
-        GetGroupControl1().Size = New System.Drawing.Size(615, 161)
-        GetGroupControl1().TabIndex = 544
-        GetGroupControl1().Text = CallerVerifier.GetString2(-1144172237)
-        GetSimpleButton1().ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142958054)), System.Drawing.Image)
-        GetSimpleButton1().Location = New System.Drawing.Point(498, 96)
-        GetSimpleButton1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton1().Name = CallerVerifier.GetString2(-1144059179)
-        GetSimpleButton1().Size = New System.Drawing.Size(27, 25)
-        GetSimpleButton1().TabIndex = 553
-        GetSimpleButton1().Text = CallerVerifier.GetString2(-1144326602)
-        GetSimpleButton1().ToolTip = CallerVerifier.GetString2(-1144326602)
-        GetSimpleButton2().ImageOptions.Image = ImageResources.GetBitmap2()
-        GetSimpleButton2().Location = New System.Drawing.Point(495, 128)
-        GetSimpleButton2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton2().Name = CallerVerifier.GetString2(-1142032950)
-        GetSimpleButton2().Size = New System.Drawing.Size(30, 25)
+        Me.SpinEdit4.SuperTip = superToolTip16
+        Me.SpinEdit4.TabIndex = 580
+        Me.TextEdit43.Location = New System.Drawing.Point(167, 102)
+        Me.TextEdit43.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit43.MenuManager = Me.BarManager
+        Me.TextEdit43.Name = CallerVerifier.GetString2(-1142033313)
+        Me.TextEdit43.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit43.Properties.PasswordChar = "*"c
+        Me.TextEdit43.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit43.TabIndex = 15
+        Me.LabelControl30.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl30.Location = New System.Drawing.Point(13, 106)
+        Me.LabelControl30.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl30.Name = CallerVerifier.GetString2(-1144250334)
+        Me.LabelControl30.Size = New System.Drawing.Size(58, 16)
+        Me.LabelControl30.TabIndex = 537
+        Me.LabelControl30.Text = CallerVerifier.GetString2(-1144134800)
+        Me.LabelControl31.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl31.Location = New System.Drawing.Point(13, 138)
+        Me.LabelControl31.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl31.Name = CallerVerifier.GetString2(-1144240917)
+        Me.LabelControl31.Size = New System.Drawing.Size(55, 16)
+        Me.LabelControl31.TabIndex = 553
+        Me.LabelControl31.Text = CallerVerifier.GetString2(-1144134847)
+        Me.TextEdit44.Location = New System.Drawing.Point(167, 134)
+        Me.TextEdit44.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit44.MenuManager = Me.BarManager
+        Me.TextEdit44.Name = CallerVerifier.GetString2(-1142033345)
+        Me.TextEdit44.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit44.Properties.PasswordChar = "*"c
+        Me.TextEdit44.Size = New System.Drawing.Size(225, 22)
+        Me.TextEdit44.TabIndex = 17
+        Me.SimpleButton21.ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1143034530)), System.Drawing.Image)
+        Me.SimpleButton21.Location = New System.Drawing.Point(167, 64)
+        Me.SimpleButton21.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton21.Name = CallerVerifier.GetString2(-1144237479)
+        Me.SimpleButton21.Size = New System.Drawing.Size(180, 31)
+        Me.SimpleButton21.TabIndex = 551
+        Me.SimpleButton21.Text = CallerVerifier.GetString2(-1142034226)
+        Me.SimpleButton21.ToolTip = CallerVerifier.GetString2(-1142034226)
+        Me.TextEdit45.Location = New System.Drawing.Point(167, 32)
+        Me.TextEdit45.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit45.MenuManager = Me.BarManager
+        Me.TextEdit45.Name = CallerVerifier.GetString2(-1142033377)
+        Me.TextEdit45.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit45.Size = New System.Drawing.Size(359, 22)
+        Me.TextEdit45.TabIndex = 1
+        Me.LabelControl32.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl32.Location = New System.Drawing.Point(13, 36)
+        Me.LabelControl32.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl32.Name = CallerVerifier.GetString2(-1144240390)
+        Me.LabelControl32.Size = New System.Drawing.Size(49, 16)
+        Me.LabelControl32.TabIndex = 535
+        Me.LabelControl32.Text = CallerVerifier.GetString2(-1142034150)
+        Me.XtraTabPage1.Controls.Add(Me.GroupControl1)
+        Me.XtraTabPage1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage1.Name = CallerVerifier.GetString2(-1142032921)
+        Me.XtraTabPage1.Size = New System.Drawing.Size(641, 349)
+        Me.XtraTabPage1.Text = CallerVerifier.GetString2(-1144183775)
+        Me.GroupControl1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.GroupControl1.Controls.Add(Me.SimpleButton1)
+        Me.GroupControl1.Controls.Add(Me.SimpleButton2)
+        Me.GroupControl1.Controls.Add(Me.LabelControl26)
+        Me.GroupControl1.Controls.Add(Me.SimpleButton3)
+        Me.GroupControl1.Controls.Add(Me.TextEdit1)
+        Me.GroupControl1.Controls.Add(Me.TextEdit2)
+        Me.GroupControl1.Controls.Add(Me.LabelControl2)
+        Me.GroupControl1.Controls.Add(Me.TextEdit3)
+        Me.GroupControl1.Controls.Add(Me.LabelControl3)
+        Me.GroupControl1.Controls.Add(Me.TextEdit4)
+        Me.GroupControl1.Controls.Add(Me.LabelControl4)
+        Me.GroupControl1.Location = New System.Drawing.Point(3, 4)
+        Me.GroupControl1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GroupControl1.Name = CallerVerifier.GetString2(-1143189459)
+        Me.GroupControl1.Size = New System.Drawing.Size(615, 161)
+        Me.GroupControl1.TabIndex = 544
+        Me.GroupControl1.Text = CallerVerifier.GetString2(-1144172237)
+        Me.SimpleButton1.ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142958054)), System.Drawing.Image)
+        Me.SimpleButton1.Location = New System.Drawing.Point(498, 96)
+        Me.SimpleButton1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton1.Name = CallerVerifier.GetString2(-1144059179)
+        Me.SimpleButton1.Size = New System.Drawing.Size(27, 25)
+        Me.SimpleButton1.TabIndex = 553
+        Me.SimpleButton1.Text = CallerVerifier.GetString2(-1144326602)
+        Me.SimpleButton1.ToolTip = CallerVerifier.GetString2(-1144326602)
+        Me.SimpleButton2.ImageOptions.Image = ImageResources.GetBitmap2()
+        Me.SimpleButton2.Location = New System.Drawing.Point(495, 128)
+        Me.SimpleButton2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton2.Name = CallerVerifier.GetString2(-1142032950)
+        Me.SimpleButton2.Size = New System.Drawing.Size(30, 25)
         toolTipTitleItem17.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem17.Text = CallerVerifier.GetString2(-1142032940)
         superToolTip17.Items.Add(toolTipTitleItem17)
         superToolTip17.Items.Add(toolTipItem17)
-        GetSimpleButton2().SuperTip = superToolTip17
-        GetSimpleButton2().TabIndex = 557
-        GetSimpleButton2().ToolTipTitle = CallerVerifier.GetString2(-1144056622)
-        GetLabelControl26().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl26().Location = New System.Drawing.Point(13, 132)
-        GetLabelControl26().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl26().Name = CallerVerifier.GetString2(-1144228727)
-        GetLabelControl26().Size = New System.Drawing.Size(48, 16)
-        GetLabelControl26().TabIndex = 556
-        GetLabelControl26().Text = CallerVerifier.GetString2(-1142032705)
-        GetSimpleButton3().ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142990341)), System.Drawing.Image)
-        GetSimpleButton3().Location = New System.Drawing.Point(469, 96)
-        GetSimpleButton3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetSimpleButton3().Name = CallerVerifier.GetString2(-1144003853)
-        GetSimpleButton3().Size = New System.Drawing.Size(27, 25)
-        GetSimpleButton3().TabIndex = 551
-        GetSimpleButton3().Text = CallerVerifier.GetString2(-1144326245)
-        GetSimpleButton3().ToolTip = CallerVerifier.GetString2(-1144326245)
-        GetTextEdit1().Location = New System.Drawing.Point(87, 128)
-        GetTextEdit1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit1().MenuManager = GetBarManager()
-        GetTextEdit1().Name = CallerVerifier.GetString2(-1142032760)
-        GetTextEdit1().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit1().Size = New System.Drawing.Size(400, 22)
-        GetTextEdit1().TabIndex = 555
-        GetTextEdit2().Location = New System.Drawing.Point(87, 96)
-        GetTextEdit2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit2().MenuManager = GetBarManager()
-        GetTextEdit2().Name = CallerVerifier.GetString2(-1142032739)
-        GetTextEdit2().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit2().Size = New System.Drawing.Size(374, 22)
-        GetTextEdit2().TabIndex = 554
-        GetLabelControl2().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl2().Location = New System.Drawing.Point(13, 100)
-        GetLabelControl2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl2().Name = CallerVerifier.GetString2(-1144235358)
-        GetLabelControl2().Size = New System.Drawing.Size(52, 16)
-        GetLabelControl2().TabIndex = 553
-        GetLabelControl2().Text = CallerVerifier.GetString2(-1142032798)
-        GetTextEdit3().Location = New System.Drawing.Point(87, 64)
-        GetTextEdit3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit3().MenuManager = GetBarManager()
-        GetTextEdit3().Name = CallerVerifier.GetString2(-1142032781)
-        GetTextEdit3().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit3().Size = New System.Drawing.Size(437, 22)
-        GetTextEdit3().TabIndex = 538
-        GetLabelControl3().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl3().Location = New System.Drawing.Point(13, 68)
-        GetLabelControl3().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl3().Name = CallerVerifier.GetString2(-1144231732)
-        GetLabelControl3().Size = New System.Drawing.Size(58, 16)
-        GetLabelControl3().TabIndex = 537
-        GetLabelControl3().Text = CallerVerifier.GetString2(-1142032832)
-        GetTextEdit4().Location = New System.Drawing.Point(87, 32)
-        GetTextEdit4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetTextEdit4().MenuManager = GetBarManager()
-        GetTextEdit4().Name = CallerVerifier.GetString2(-1142140885)
-        GetTextEdit4().Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        GetTextEdit4().Size = New System.Drawing.Size(437, 22)
-        GetTextEdit4().TabIndex = 536
-        GetLabelControl4().AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        GetLabelControl4().Location = New System.Drawing.Point(13, 36)
-        GetLabelControl4().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetLabelControl4().Name = CallerVerifier.GetString2(-1144240129)
-        GetLabelControl4().Size = New System.Drawing.Size(28, 16)
-        GetLabelControl4().TabIndex = 535
-        GetLabelControl4().Text = CallerVerifier.GetString2(-1142032816)
-        GetXtraTabPage2().Controls.Add(GetMemoEdit1())
-        GetXtraTabPage2().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetXtraTabPage2().Name = CallerVerifier.GetString2(-1144056754)
-        GetXtraTabPage2().Size = New System.Drawing.Size(641, 349)
-        GetXtraTabPage2().Text = CallerVerifier.GetString2(-1144183563)
-        GetMemoEdit1().Dock = System.Windows.Forms.DockStyle.Fill
-        GetMemoEdit1().Location = New System.Drawing.Point(0, 0)
-        GetMemoEdit1().Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        GetMemoEdit1().Name = CallerVerifier.GetString2(-1144056533)
-        GetMemoEdit1().Size = New System.Drawing.Size(641, 349)
-        GetMemoEdit1().TabIndex = 571
+        Me.SimpleButton2.SuperTip = superToolTip17
+        Me.SimpleButton2.TabIndex = 557
+        Me.SimpleButton2.ToolTipTitle = CallerVerifier.GetString2(-1144056622)
+        Me.LabelControl26.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl26.Location = New System.Drawing.Point(13, 132)
+        Me.LabelControl26.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl26.Name = CallerVerifier.GetString2(-1144228727)
+        Me.LabelControl26.Size = New System.Drawing.Size(48, 16)
+        Me.LabelControl26.TabIndex = 556
+        Me.LabelControl26.Text = CallerVerifier.GetString2(-1142032705)
+        Me.SimpleButton3.ImageOptions.Image = CType(resources.GetObject(CallerVerifier.GetString2(-1142990341)), System.Drawing.Image)
+        Me.SimpleButton3.Location = New System.Drawing.Point(469, 96)
+        Me.SimpleButton3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SimpleButton3.Name = CallerVerifier.GetString2(-1144003853)
+        Me.SimpleButton3.Size = New System.Drawing.Size(27, 25)
+        Me.SimpleButton3.TabIndex = 551
+        Me.SimpleButton3.Text = CallerVerifier.GetString2(-1144326245)
+        Me.SimpleButton3.ToolTip = CallerVerifier.GetString2(-1144326245)
+        Me.TextEdit1.Location = New System.Drawing.Point(87, 128)
+        Me.TextEdit1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit1.MenuManager = Me.BarManager
+        Me.TextEdit1.Name = CallerVerifier.GetString2(-1142032760)
+        Me.TextEdit1.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit1.Size = New System.Drawing.Size(400, 22)
+        Me.TextEdit1.TabIndex = 555
+        Me.TextEdit2.Location = New System.Drawing.Point(87, 96)
+        Me.TextEdit2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit2.MenuManager = Me.BarManager
+        Me.TextEdit2.Name = CallerVerifier.GetString2(-1142032739)
+        Me.TextEdit2.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit2.Size = New System.Drawing.Size(374, 22)
+        Me.TextEdit2.TabIndex = 554
+        Me.LabelControl2.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl2.Location = New System.Drawing.Point(13, 100)
+        Me.LabelControl2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl2.Name = CallerVerifier.GetString2(-1144235358)
+        Me.LabelControl2.Size = New System.Drawing.Size(52, 16)
+        Me.LabelControl2.TabIndex = 553
+        Me.LabelControl2.Text = CallerVerifier.GetString2(-1142032798)
+        Me.TextEdit3.Location = New System.Drawing.Point(87, 64)
+        Me.TextEdit3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit3.MenuManager = Me.BarManager
+        Me.TextEdit3.Name = CallerVerifier.GetString2(-1142032781)
+        Me.TextEdit3.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit3.Size = New System.Drawing.Size(437, 22)
+        Me.TextEdit3.TabIndex = 538
+        Me.LabelControl3.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl3.Location = New System.Drawing.Point(13, 68)
+        Me.LabelControl3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl3.Name = CallerVerifier.GetString2(-1144231732)
+        Me.LabelControl3.Size = New System.Drawing.Size(58, 16)
+        Me.LabelControl3.TabIndex = 537
+        Me.LabelControl3.Text = CallerVerifier.GetString2(-1142032832)
+        Me.TextEdit4.Location = New System.Drawing.Point(87, 32)
+        Me.TextEdit4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.TextEdit4.MenuManager = Me.BarManager
+        Me.TextEdit4.Name = CallerVerifier.GetString2(-1142140885)
+        Me.TextEdit4.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextEdit4.Size = New System.Drawing.Size(437, 22)
+        Me.TextEdit4.TabIndex = 536
+        Me.LabelControl4.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.LabelControl4.Location = New System.Drawing.Point(13, 36)
+        Me.LabelControl4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.LabelControl4.Name = CallerVerifier.GetString2(-1144240129)
+        Me.LabelControl4.Size = New System.Drawing.Size(28, 16)
+        Me.LabelControl4.TabIndex = 535
+        Me.LabelControl4.Text = CallerVerifier.GetString2(-1142032816)
+        Me.XtraTabPage2.Controls.Add(Me.MemoEdit1)
+        Me.XtraTabPage2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.XtraTabPage2.Name = CallerVerifier.GetString2(-1144056754)
+        Me.XtraTabPage2.Size = New System.Drawing.Size(641, 349)
+        Me.XtraTabPage2.Text = CallerVerifier.GetString2(-1144183563)
+        Me.MemoEdit1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MemoEdit1.Location = New System.Drawing.Point(0, 0)
+        Me.MemoEdit1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.MemoEdit1.Name = CallerVerifier.GetString2(-1144056533)
+        Me.MemoEdit1.Size = New System.Drawing.Size(641, 349)
+        Me.MemoEdit1.TabIndex = 571
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(643, 462)
-        Me.Controls.Add(GetXtraTabControl())
-        Me.Controls.Add(GetBarDockControl3())
-        Me.Controls.Add(GetBarDockControl4())
-        Me.Controls.Add(GetBarDockControl2())
-        Me.Controls.Add(GetBarDockControl1())
+        Me.Controls.Add(Me.XtraTabControl)
+        Me.Controls.Add(Me.BarDockControl3)
+        Me.Controls.Add(Me.BarDockControl4)
+        Me.Controls.Add(Me.BarDockControl2)
+        Me.Controls.Add(Me.BarDockControl1)
         Me.IconOptions.Icon = CType(resources.GetObject(CallerVerifier.GetString2(-1142032851)), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Name = CallerVerifier.GetString2(-1143616038)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = CallerVerifier.GetString2(-1142032890)
-        CType(GetBarManager(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetBehaviorManager(), System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetXtraTabControl(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetXtraTabControl().ResumeLayout(False)
-        GetXtraTabPage3().ResumeLayout(False)
-        CType(GetGroupControl2(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl2().ResumeLayout(False)
-        GetGroupControl2().PerformLayout()
-        CType(GetTextEdit5().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit6().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit7().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit8().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetGroupControl3(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl3().ResumeLayout(False)
-        GetGroupControl3().PerformLayout()
-        CType(GetComboBoxEdit1().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit33().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetSpinEdit1().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit9().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit10().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit11().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        GetXtraTabPage4().ResumeLayout(False)
-        CType(GetGroupControl4(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl4().ResumeLayout(False)
-        GetGroupControl4().PerformLayout()
-        CType(GetTextEdit12().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit13().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit14().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit15().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetGroupControl5(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl5().ResumeLayout(False)
-        GetGroupControl5().PerformLayout()
-        CType(GetSpinEdit2().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit16().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit34().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit18().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        GetXtraTabPage5().ResumeLayout(False)
-        CType(GetGroupControl7(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl7().ResumeLayout(False)
-        GetGroupControl7().PerformLayout()
-        CType(GetTextEdit35().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit20().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetGroupControl6(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl6().ResumeLayout(False)
-        GetGroupControl6().PerformLayout()
-        CType(GetTextEdit36().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetSpinEdit3().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit37().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit38().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit39().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        GetXtraTabPage6().ResumeLayout(False)
-        CType(GetGroupControl8(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl8().ResumeLayout(False)
-        GetGroupControl8().PerformLayout()
-        CType(GetTextEdit40().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit26().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit41().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit42().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetGroupControl9(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl9().ResumeLayout(False)
-        GetGroupControl9().PerformLayout()
-        CType(GetSpinEdit4().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit43().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit44().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit45().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        GetXtraTabPage1().ResumeLayout(False)
-        CType(GetGroupControl1(), System.ComponentModel.ISupportInitialize).EndInit()
-        GetGroupControl1().ResumeLayout(False)
-        GetGroupControl1().PerformLayout()
-        CType(GetTextEdit1().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit2().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit3().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(GetTextEdit4().Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        GetXtraTabPage2().ResumeLayout(False)
-        CType(GetMemoEdit1().Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BehaviorManager, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XtraTabControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabControl.ResumeLayout(False)
+        Me.XtraTabPage3.ResumeLayout(False)
+        CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl2.ResumeLayout(False)
+        Me.GroupControl2.PerformLayout()
+        CType(Me.TextEdit5.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit7.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl3.ResumeLayout(False)
+        Me.GroupControl3.PerformLayout()
+        CType(Me.ComboBoxEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit33.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit9.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit10.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage4.ResumeLayout(False)
+        CType(Me.GroupControl4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl4.ResumeLayout(False)
+        Me.GroupControl4.PerformLayout()
+        CType(Me.TextEdit12.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit13.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit14.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit15.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl5.ResumeLayout(False)
+        Me.GroupControl5.PerformLayout()
+        CType(Me.SpinEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit16.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit34.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit18.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage5.ResumeLayout(False)
+        CType(Me.GroupControl7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl7.ResumeLayout(False)
+        Me.GroupControl7.PerformLayout()
+        CType(Me.TextEdit35.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit20.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl6.ResumeLayout(False)
+        Me.GroupControl6.PerformLayout()
+        CType(Me.TextEdit36.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SpinEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit37.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit38.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit39.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage6.ResumeLayout(False)
+        CType(Me.GroupControl8, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl8.ResumeLayout(False)
+        Me.GroupControl8.PerformLayout()
+        CType(Me.TextEdit40.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit26.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit41.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit42.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl9, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl9.ResumeLayout(False)
+        Me.GroupControl9.PerformLayout()
+        CType(Me.SpinEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit43.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit44.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit45.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage1.ResumeLayout(False)
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.GroupControl1.PerformLayout()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.XtraTabPage2.ResumeLayout(False)
+        CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

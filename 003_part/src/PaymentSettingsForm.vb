@@ -28,54 +28,54 @@ Partial Public NotInheritable Class PaymentSettingsForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _seventhTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _seventhTabButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _seventhTabLabel1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _seventhTabSpin1 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _seventhTabTextBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton13 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEdit3 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents TextEdit37 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _seventhTabLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _seventhTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _seventhTabTextBox2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _seventhTabButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _seventhTabTextBox3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _seventhTabLabel4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _eighthTabGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _eighthTabTextBox1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _eighthTabTextBox2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _eighthTabLabel1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _eighthTabLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _eighthTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _eighthTabTextBox3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _eighthTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _eighthTabButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _eighthTabButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _ninthTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _ninthTabGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _ninthTabTextBox1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _ninthTabTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit38 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton17 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit39 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit35 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit20 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit40 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton15 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton18 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit41 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit42 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _ninthTabLabel1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _ninthTabLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _ninthTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _ninthTabTextBox3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton16 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit36 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _ninthTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _ninthTabTextBox4 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _tenthTabGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _tenthTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _tenthTabButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton19 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _tenthTabLabel1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _tenthTabSpin1 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _tenthTabTextBox1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _tenthTabLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _tenthTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _tenthTabTextBox2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _tenthTabButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _tenthTabTextBox3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _tenthTabLabel4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEdit4 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents TextEdit43 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl31 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit44 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton21 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit45 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl32 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' This is the only combo box on the form, and it sits in the tenth group with the same field
     ''' layout as the sixth and seventh groups.
     ''' </summary>
-    Friend WithEvents _tenthTabComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
 
     ''' <summary>
     ''' This is read once per form instance while the instance is built, before any control exists.
