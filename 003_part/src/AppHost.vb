@@ -48,6 +48,28 @@ Partial Public NotInheritable Class AppHost
         Return Instance(name, Function() New Form With {.Name = name, .Text = name})
     End Function
 
+    ' The handlers bxwj, bxux and bxaf, which the window's own handlers call, are not in the source:
+    ' like the lost forms below, each shows the plain window titled with its name.
+    Private Sub bxwj(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        Plain(NameOf(bxwj)).Show(Me)
+    End Sub
+
+    Private Sub bxux(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        Plain(NameOf(bxux)).Show(Me)
+    End Sub
+
+    Private Sub bxaf()
+        Plain(NameOf(bxaf)).Show(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Start-up calls this for the data folder's "zip" and "crys.key" files when they are there;
+    ''' the code that decrypts them is not in the source, so it fails and start-up reports it.
+    ''' </summary>
+    Private Sub DecryptFile(ByVal path As String)
+        Throw New NotSupportedException(path)
+    End Sub
+
     Friend Shared Function MainForm() As AppHost
         Return My.Forms.AppHost
     End Function
@@ -414,8 +436,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(LoggingSettingsForm))
     End Function
 
-    Friend Shared Function MainMenu() As Form
-        Return Plain(NameOf(MainMenu))
+    Friend Shared Function MainMenu() As DevExpress.XtraEditors.XtraForm
+        Return CType(Instance(NameOf(MainMenu), Function() New DevExpress.XtraEditors.XtraForm With {.Name = NameOf(MainMenu), .Text = NameOf(MainMenu)}), DevExpress.XtraEditors.XtraForm)
     End Function
 
     Friend Shared Function MainMenuForm() As Form

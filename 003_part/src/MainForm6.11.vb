@@ -586,10 +586,10 @@ Partial Public NotInheritable Class AppHost
     Private Sub ToggleCaptionState(sender As Object, e As ItemClickEventArgs)
         If RefreshTimer.Enabled Then
             RefreshTimer.Enabled = False
-            bbtnLock.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143665173))
+            ScheduleStatusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143665173))
         Else
             RefreshTimer.Enabled = True
-            bbtnLock.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144227339))
+            ScheduleStatusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144227339))
         End If
     End Sub
 

@@ -522,8 +522,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub HandleBxanClick(sender As Object, e As ItemClickEventArgs)
-        ' The arguments are passed straight on to RefreshRecordsFromDatabase as Nothing.
-        RefreshRecordsFromDatabase(Nothing, Nothing)
+        RefreshRecordsFromDatabase()
     End Sub
 
     Private Sub ShowCotqWindow(sender As Object, e As ItemClickEventArgs)

@@ -459,9 +459,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub RefreshRecordsItem(sender As Object, e As ItemClickEventArgs)
-        ' Passes Nothing for both arguments, so RefreshRecordsFromDatabase must not read sender or
-        ' e.
-        RefreshRecordsFromDatabase(Nothing, Nothing)
+        RefreshRecordsFromDatabase()
     End Sub
 
     Private Sub OpenUtilityForm13(sender As Object, e As ItemClickEventArgs)

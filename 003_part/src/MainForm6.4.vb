@@ -12,9 +12,9 @@ Partial Public NotInheritable Class AppHost
             MainMenuHelper.LastResult &= ""
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If My.Application.Info.Version.ToString.Substring(0, My.Application.Info.Version.ToString.Length - 1) = "5.7.0.12" Then
-                GetBarStatic13().Caption = String.Format("Version 5.7.0.12{0}.", LicenseManager.TrimVersionSuffix(My.Application.Info.Version.ToString))
+                BarStatic13.Caption = String.Format("Version 5.7.0.12{0}.", LicenseManager.TrimVersionSuffix(My.Application.Info.Version.ToString))
             Else
-                GetBarStatic13().Caption = String.Format("Version 5.7.0.12{0}.", My.Application.Info.Version.ToString())
+                BarStatic13.Caption = String.Format("Version 5.7.0.12{0}.", My.Application.Info.Version.ToString())
             End If
 
             DataAccess.SettingsKey.SetValue("app_path", Application.StartupPath, RegistryValueKind.String)
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class AppHost
             tempDatabasePath = AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, "zip\u.txt")
             If Not File.Exists(tempDatabasePath) And File.Exists(folderTemp) Then
                 Call DecryptFile(folderTemp)
-                Call ApplyDecryptedFiles()
+                Call UpdateFolderSettings()
                 If Not Directory.Exists(AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, "zip")) Then
                     Call Directory.CreateDirectory(AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, "zip"))
                 End If

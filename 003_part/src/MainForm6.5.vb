@@ -289,7 +289,7 @@ Partial Public NotInheritable Class AppHost
                         SplashScreenManager.CloseForm(False)
                         AppHost.AppHost.ConnectionForm.ShowDialog(Me)
                     Else
-                        GetBarStatic10.Caption = CallerVerifier.GetString2(-1143653694)
+                        BarStatic10.Caption = CallerVerifier.GetString2(-1143653694)
                         AppHelper.IsLicenseValid = True
                         MainMenuHelper.IsConfigured = False
                         MainMenuHelper.StatusText = String.Empty
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class AppHost
 
                         ToolbarItem29.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143593221)) & CallerVerifier.GetString2(-1144118488) & rd68(CallerVerifier.GetString2(-1143668664))
 
-                        GetMenuButton14.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143685344)) & CallerVerifier.GetString2(-1144118488) & rd68(CallerVerifier.GetString2(-1143668642))
+                        MenuButton14.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143685344)) & CallerVerifier.GetString2(-1144118488) & rd68(CallerVerifier.GetString2(-1143668642))
 
                         ToolbarItem32.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144226623)) & CallerVerifier.GetString2(-1144118488) & rd68(CallerVerifier.GetString2(-1143667916))
 
@@ -591,7 +591,7 @@ Partial Public NotInheritable Class AppHost
 
                         ToolbarItem29.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143593221)) & CallerVerifier.GetString2(-1144118488) & rd(CallerVerifier.GetString2(-1143668664))
 
-                        GetMenuButton14.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143685344)) & CallerVerifier.GetString2(-1144118488) & rd(CallerVerifier.GetString2(-1143668642))
+                        MenuButton14.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143685344)) & CallerVerifier.GetString2(-1144118488) & rd(CallerVerifier.GetString2(-1143668642))
 
                         ToolbarItem32.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144226623)) & CallerVerifier.GetString2(-1144118488) & rd(CallerVerifier.GetString2(-1143667916))
 
@@ -640,9 +640,9 @@ Partial Public NotInheritable Class AppHost
             If Not DataAccess.HasStoredLicense() Then
                 DataAccess.SaveRegistrySettings()
             End If
-            GetBarStatic11.Caption = AppHelper.GetTodayShortDate()
+            BarStatic11.Caption = AppHelper.GetTodayShortDate()
 
-            GetBarStatic12.Caption = AppHelper.GetTimeOfDayText()
+            BarStatic12.Caption = AppHelper.GetTimeOfDayText()
 
             BonusSkins.Register()
 
@@ -768,7 +768,7 @@ Partial Public NotInheritable Class AppHost
                 If tmrCDI > 0 Then
                     ' The tick runs once immediately, so the information appears before the first
                     ' interval elapses. This interval has no 5000 ms floor.
-                    DayInfoTimer_Tick(Nothing, Nothing)
+                    UpdateBarCaptions(Nothing, Nothing)
                     DayInfoTimer.Interval = tmrCDI
                     DayInfoTimer.Enabled = True
                 End If
@@ -797,7 +797,7 @@ Partial Public NotInheritable Class AppHost
             Catch
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143665156), 10000)
             End Try
-            GetBarStatic13.Caption = String.Format(CallerVerifier.GetString2(-1143664984), GetBarStatic13.Caption, MainMenuHelper.LastMessage)
+            BarStatic13.Caption = String.Format(CallerVerifier.GetString2(-1143664984), BarStatic13.Caption, MainMenuHelper.LastMessage)
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517408), CallerVerifier.GetString2(-1144099316)) = CallerVerifier.GetString2(-1144101506) Then
                 AppHelper.WriteDiagnosticsReport()
             End If

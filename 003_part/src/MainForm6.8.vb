@@ -536,9 +536,9 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.OpenReportPreview(Me, String.Empty, CallerVerifier.GetString2(-1143509427), String.Empty)
     End Sub
     Private Sub RunPrimaryAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
-        ExecutePrimaryAction()
+        RefreshRecordsFromDatabase()
     End Sub
     Private Sub RunSecondaryAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
-        ExecuteSecondaryAction()
+        RefreshRecordsFromDatabaseAlt()
     End Sub
 End Class

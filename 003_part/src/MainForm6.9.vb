@@ -416,7 +416,7 @@ Partial Public NotInheritable Class AppHost
                         ' letter case end up under the same name.
                         bsi.Name = CallerVerifier.GetString2(-1144194661) & dR.Item(0).ToString.ToUpper
                         BarManager1.Items.Add(bsi)
-                        ToolbarSubItem10().ItemLinks.Add(bsi)
+                        ToolbarSubItem10.ItemLinks.Add(bsi)
                         bsi.PaintStyle = BarItemPaintStyle.CaptionInMenu
                         bsi.Glyph = ImageResources.BitmapResource079()
                         bsi.Tag = dR.Item(0).ToString.ToUpper
@@ -435,7 +435,7 @@ Partial Public NotInheritable Class AppHost
                     ' An empty column 2 puts the button straight under the root submenu. Any other
                     ' value must name a group created by the first pass.
                     If dR.Item(2).ToString.Length = 0 Then
-                        bsi = ToolbarSubItem10()
+                        bsi = ToolbarSubItem10
                     Else
                         bsi = CType(BarManager1.Items(CallerVerifier.GetString2(-1144194661) & dR.Item(2).ToString.ToUpper), BarSubItem)
                     End If
@@ -479,7 +479,7 @@ Partial Public NotInheritable Class AppHost
     ''' load event does not add the same entries twice.
     ''' </summary>
     Private Sub OnToolbarLoaded(aa As Object, [as] As EventArgs)
-        If AppHelper.HasNoVisibleLinks(ToolbarSubItem10()) Then LoadToolbarItems()
+        If AppHelper.HasNoVisibleLinks(ToolbarSubItem10) Then LoadToolbarItems()
     End Sub
 
     ''' <summary>
