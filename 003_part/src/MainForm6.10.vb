@@ -11,7 +11,7 @@ Partial Public NotInheritable Class AppHost
     ''' it owned by this window and shows it. Any exception is dropped, and Finally closes the wait
     ''' screen.
     ''' </summary>
-    Private Sub OpenEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button297.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             ' ActivateOwnedForm returns False when no open form matched, and only then is a new
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub OpenViewerForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenViewerForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button298.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144895138)) = False Then
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub OpenListForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenListForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button299.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144895237)) = False Then
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenDetailForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDetailForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button300.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144895429)) = False Then
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSearchForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSearchForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3022.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144894357)) = False Then
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub TickTimer_Tick(sender As Object, e As System.EventArgs)
+    Private Sub TickTimer_Tick(sender As Object, e As System.EventArgs) Handles TickTimer.Tick
 
         ' Stays 0 when the count query throws, so the Finally block then passes 0 to the logging
         ' overload.
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ToggleEnabledState(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleEnabledState(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles StaticItem012.ItemClick
         ' Pauses or resumes the polling timer and switches the status caption to match its new
         ' state.
         If TickTimer.Enabled = True Then
@@ -147,25 +147,25 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub ShowInfoDialog3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowInfoDialog3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3032.ItemClick
         ' The shared ControlTypeName is set first because it is passed to OpenPrintPreview, and it
         ' keeps this value after the call.
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143605148) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144100262)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143605158)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
 
-    Private Sub ShowNoticeDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowNoticeDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button304.ItemClick
         ' Same order as above: the shared field is set first and then passed in, and it keeps the
         ' value afterwards.
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143604765)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143604793)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
 
-    Private Sub ShowPromptDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowPromptDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button305.ItemClick
         FormLauncher.ShowReportPreview(Me, String.Empty, CallerVerifier.GetString2(-1143604896), String.Empty)
     End Sub
 
-    Private Sub OpenWizardForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenWizardForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button306.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604943)) = False Then
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenOptionsForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenOptionsForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button307.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604975)) = False Then
@@ -193,10 +193,10 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowAboutDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowAboutDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button308.ItemClick
         FormLauncher.OpenStartForm(Me)
     End Sub
-    Private Sub OpenReportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button309.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144863467)) = False Then
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenChartForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenChartForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button310.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144661227)) = False Then
@@ -222,32 +222,32 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowFirstWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowFirstWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button311.ItemClick
 
         ' Show(Me) makes this window the owner of the returned window, so it stays in front of
         ' this one.
         AppHost.AppHost.GetFirstWindow().Show(Me)
     End Sub
-    Private Sub ShowSecondWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSecondWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3122.ItemClick
         AppHost.AppHost.GetSecondWindow().Show(Me)
     End Sub
-    Private Sub ShowThirdWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowThirdWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3132.ItemClick
         AppHost.AppHost.GetThirdWindow().Show(Me)
     End Sub
-    Private Sub ShowFourthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowFourthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button314.ItemClick
         AppHost.AppHost.GetFourthWindow().Show(Me)
 
     End Sub
-    Private Sub ShowFifthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowFifthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button315.ItemClick
         AppHost.AppHost.GetFifthWindow().Show(Me)
     End Sub
-    Private Sub ShowSixthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSixthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button316.ItemClick
         AppHost.AppHost.GetSixthWindow().Show(Me)
     End Sub
-    Private Sub ShowSeventhWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSeventhWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button317.ItemClick
         AppHost.AppHost.GetSeventhWindow().Show(Me)
     End Sub
-    Private Sub OpenTemplateForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenTemplateForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button318.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604494)) = False Then
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenFilterForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenFilterForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button319.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604540)) = False Then
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenMappingForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenMappingForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button320.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144860124)) = False Then
@@ -286,7 +286,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenLogForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLogForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button321.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144194185)) = False Then
@@ -299,7 +299,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBackupForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBackupForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3222.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144680459)) = False Then
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenExportForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenExportForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3232.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144863223)) = False Then
@@ -325,11 +325,11 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowEighthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowEighthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button325.ItemClick
 
         AppHost.AppHost.GetEighthWindow().Show(Me)
     End Sub
-    Private Sub OpenHelpLink(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenHelpLink(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button326.ItemClick
         ' CDbl throws when DefaultTitle is not numeric text, and this handler has no Try, so that
         ' exception leaves the handler. A value of exactly 1.0 picks the first target and any
         ' other number picks the second.
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class AppHost
             System.Diagnostics.Process.Start(CallerVerifier.GetString2(-1144167143))
         End If
     End Sub
-    Private Sub OpenSupportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSupportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button327.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144913774)) = False Then
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenNoteForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenNoteForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button328.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
 
@@ -366,7 +366,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenProfileForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenProfileForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button329.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144881255)) = False Then
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenHistoryForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenHistoryForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button330.ItemClick
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
@@ -393,7 +393,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSummaryForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSummaryForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button331.ItemClick
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
@@ -407,25 +407,25 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowWarningDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowWarningDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3322.ItemClick
         FormLauncher.ShowFormattedReport(Me, String.Empty, CallerVerifier.GetString2(-1143604247), String.Empty)
     End Sub
-    Private Sub ShowErrorDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowErrorDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button78.ItemClick
         FormLauncher.ShowTextReport(Me, String.Empty, CallerVerifier.GetString2(-1143604334), String.Empty)
     End Sub
-    Private Sub ShowProgressDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowProgressDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button79.ItemClick
         FormLauncher.ShowEditDialog(Me, 7, 0, String.Empty, 0)
     End Sub
-    Private Sub ShowCodeDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCodeDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button80.ItemClick
         FormLauncher.ShowEditDialog(Me, 8, 0, String.Empty, 0)
     End Sub
-    Private Sub ShowConfirmDialog2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowConfirmDialog2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button81.ItemClick
         FormLauncher.ShowSummaryReport(Me, String.Empty, CallerVerifier.GetString2(-1143604449), String.Empty)
     End Sub
-    Private Sub ShowQuestionDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowQuestionDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button82.ItemClick
         FormLauncher.ShowListReport(Me, String.Empty, CallerVerifier.GetString2(-1143604072), String.Empty)
     End Sub
-    Private Sub OpenSettingsForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSettingsForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button83.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             ' Assigned before the open-or-activate check, so the shared ControlTypeName changes
@@ -441,7 +441,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowCoqfWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoqfWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button84.ItemClick
         ' A failure in getting or showing the window is dropped here. OnAlertClick goes through
         ' this handler too, so an alert click never raises from it.
         Try
@@ -451,7 +451,7 @@ Partial Public NotInheritable Class AppHost
         End Try
 
     End Sub
-    Private Sub OpenApplicationForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenApplicationForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button85.ItemClick
         ' This handler has no wait screen and no Try, so an exception from creating or showing the
         ' form leaves it.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144190055)) = False Then
@@ -462,16 +462,16 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub OnAlertClick(sender As Object, e As AlertClickEventArgs)
+    Private Sub OnAlertClick(sender As Object, e As AlertClickEventArgs) Handles NotificationAlerter.AlertClick
         ' Clicking the alert opens the same window as the menu item. ShowCoqfWindow never reads
         ' the Nothing arguments.
         ShowCoqfWindow(Nothing, Nothing)
     End Sub
 
-    Private Sub ShowNinthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowNinthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button86.ItemClick
         AppHost.AppHost.GetNinthWindow().Show(Me)
     End Sub
-    Private Sub OpenTaskForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenTaskForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button87.ItemClick
         ' Same as the handler above, with no wait screen and no Try.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144494600)) = False Then
             Dim ff As New FileCopyForm2(False)
@@ -481,7 +481,7 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub ShowCotcWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCotcWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button88.ItemClick
         ' A failure in getting or showing this window is dropped, and nothing is shown to the
         ' user.
         Try
@@ -489,13 +489,13 @@ Partial Public NotInheritable Class AppHost
         Catch
         End Try
     End Sub
-    Private Sub ShowCoszWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoszWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button89.ItemClick
         AppHost.AppHost.GetEleventhWindow().Show(Me)
     End Sub
-    Private Sub ShowCowgWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCowgWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button90.ItemClick
         AppHost.AppHost.GetTwelfthWindow().Show(Me)
     End Sub
-    Private Sub OpenContactForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenContactForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button91.ItemClick
         ' Same as the handlers above, with no wait screen and no Try.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144680123)) = False Then
             Dim ff As New GridEditorForm14(CallerVerifier.GetString2(-1143603963), CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing)
@@ -504,23 +504,23 @@ Partial Public NotInheritable Class AppHost
         End If
 
     End Sub
-    Private Sub ShowCotaWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCotaWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button92.ItemClick
         AppHost.AppHost.GetThirteenthWindow().Show(Me)
     End Sub
-    Private Sub ShowCotbWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCotbWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button93.ItemClick
         AppHost.AppHost.GetFourteenthWindow().Show(Me)
     End Sub
-    Private Sub ShowInfoPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowInfoPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button94.ItemClick
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143603480)), String.Empty, True, False, True, False, True)
     End Sub
-    Private Sub ShowListDialog2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowListDialog2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button95.ItemClick
         ' Any exception from opening the report list is dropped.
         Try
             FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, True, False, True)
         Catch
         End Try
     End Sub
-    Private Sub ShowCoupWindowGuarded(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoupWindowGuarded(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GetButtonItem01.ItemClick
         ' Opens the same window as ShowEighthWindow, but a failure here is dropped instead of
         ' leaving the handler.
         Try

@@ -17,7 +17,7 @@ Imports DevExpress.XtraRichEdit
 Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
-    Private Sub OpenReportDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportDialog(sender As Object, e As ItemClickEventArgs) Handles Button333.ItemClick
         Try
             ' The last argument (False) stops ShowForm from throwing when a wait form is already
             ' shown. Overlapping clicks therefore reuse the same wait form instead of raising an
@@ -47,13 +47,13 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowLookupPicker(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLookupPicker(sender As Object, e As ItemClickEventArgs) Handles Button334.ItemClick
         ' The translated strings go through TranslationModule.Translate. The other string
         ' arguments are passed untranslated, as lookup identifiers.
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143603519)), CallerVerifier.GetString2(-1144673097), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143603534)), Nothing, 350, 600, String.Empty, Nothing, 90)
     End Sub
 
-    Private Sub OpenCustomerList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCustomerList(sender As Object, e As ItemClickEventArgs) Handles Button335.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143603563)) Then
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenSupplierList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSupplierList(sender As Object, e As ItemClickEventArgs) Handles Button336.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144842397)) Then
@@ -83,18 +83,18 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowFirstRegisteredForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowFirstRegisteredForm(sender As Object, e As ItemClickEventArgs) Handles Button337.ItemClick
         ' The form is shown with Me as owner, so it stays above the main window. It is not tracked
         ' by ActivateOwnedForm, so the AppHost accessor decides whether repeated clicks reuse an
         ' instance.
         AppHost.AppHost.FirstRegisteredForm().Show(Me)
     End Sub
 
-    Private Sub ShowInfoMessage(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowInfoMessage(sender As Object, e As ItemClickEventArgs) Handles Button338.ItemClick
         FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1144199564), String.Empty)
     End Sub
 
-    Private Sub OpenProductList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenProductList(sender As Object, e As ItemClickEventArgs) Handles Button339.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143603595)) Then
@@ -109,11 +109,11 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowCoraForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCoraForm(sender As Object, e As ItemClickEventArgs) Handles Button340.ItemClick
         AppHost.AppHost.CoraForm().Show(Me)
     End Sub
 
-    Private Sub ShowCorbForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCorbForm(sender As Object, e As ItemClickEventArgs) Handles Button341.ItemClick
         AppHost.AppHost.CorbForm().Show(Me)
     End Sub
 
@@ -122,26 +122,26 @@ Partial Public NotInheritable Class AppHost
     ''' after the preview opens, so whatever reads DataAccess.BaseUrl later sees this value until
     ''' another handler overwrites it.
     ''' </summary>
-    Private Sub ExportWithFilter(sender As Object, e As ItemClickEventArgs)
+    Private Sub ExportWithFilter(sender As Object, e As ItemClickEventArgs) Handles Button3422.ItemClick
         DataAccess.BaseUrl = CallerVerifier.GetString2(-1143603632)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143603209)), DataAccess.BaseUrl, False, False, False, False, True)
     End Sub
 
-    Private Sub ShowReportPreview(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowReportPreview(sender As Object, e As ItemClickEventArgs) Handles Button3432.ItemClick
         ' Like ExportWithFilter, this overwrites DataAccess.BaseUrl before opening the report, and
         ' the value persists after the call.
         DataAccess.BaseUrl = CallerVerifier.GetString2(-1143603398)
         FormLauncher.OpenFilteredReport(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143603435)), DataAccess.BaseUrl)
     End Sub
 
-    Private Sub ShowSecondaryPreview(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowSecondaryPreview(sender As Object, e As ItemClickEventArgs) Handles Button344.ItemClick
         ' This overwrites DataAccess.BaseUrl before opening the report, and the value persists
         ' after the call.
         DataAccess.BaseUrl = CallerVerifier.GetString2(-1143619406)
         FormLauncher.OpenFilteredReport(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143619474)), DataAccess.BaseUrl)
     End Sub
 
-    Private Sub OpenProfileForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenProfileForm3(sender As Object, e As ItemClickEventArgs) Handles Button345.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144930188)) Then
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenContactForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenContactForm2(sender As Object, e As ItemClickEventArgs) Handles Button346.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619529)) Then
@@ -171,14 +171,14 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowCoviForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCoviForm(sender As Object, e As ItemClickEventArgs) Handles Button347.ItemClick
         ' Unlike the other AppHost forms, this one is shown without Me as owner. It is not kept
         ' above or minimized with the main window.
         AppHost.AppHost.CoviForm().Show()
 
     End Sub
 
-    Private Sub OpenTransactionForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenTransactionForm(sender As Object, e As ItemClickEventArgs) Handles Button348.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144908805)) Then
@@ -193,17 +193,17 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowLookupPickerOne(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLookupPickerOne(sender As Object, e As ItemClickEventArgs) Handles Button349.ItemClick
         ' This picker and ShowLookupPickerTwo pass the same translated title and caption strings.
         ' They differ only in the second string argument and the final numeric argument.
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143619568)), CallerVerifier.GetString2(-1144912598), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144074188)), Nothing, 350, 600, String.Empty, Nothing, 46)
     End Sub
 
-    Private Sub ShowLookupPickerTwo(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLookupPickerTwo(sender As Object, e As ItemClickEventArgs) Handles Button350.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143619568)), CallerVerifier.GetString2(-1144854856), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144074188)), Nothing, 350, 600, String.Empty, Nothing, 49)
     End Sub
 
-    Private Sub OpenCategoryForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCategoryForm(sender As Object, e As ItemClickEventArgs) Handles Button351.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144793530)) Then
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenGridForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridForm(sender As Object, e As ItemClickEventArgs) Handles Button3522.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144318385)) Then
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowNoticeDialog2(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowNoticeDialog2(sender As Object, e As ItemClickEventArgs) Handles Button353.ItemClick
         FormLauncher.OpenReportPrint(Me, String.Empty, CallerVerifier.GetString2(-1143619113), String.Empty)
     End Sub
 
@@ -243,12 +243,12 @@ Partial Public NotInheritable Class AppHost
     ''' There is no ActivateOwnedForm check and no owner here. Every click creates and shows another
     ''' independent CallerIdForm.
     ''' </summary>
-    Private Sub OpenDashboardForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDashboardForm(sender As Object, e As ItemClickEventArgs) Handles Button354.ItemClick
         Dim cmdr As New CallerIdForm
         cmdr.Show()
     End Sub
 
-    Private Sub OpenStatementForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStatementForm(sender As Object, e As ItemClickEventArgs) Handles Button355.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143495400)) Then
@@ -263,11 +263,11 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowCotsForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCotsForm(sender As Object, e As ItemClickEventArgs) Handles Button356.ItemClick
         AppHost.AppHost.CotsForm().Show(Me)
     End Sub
 
-    Private Sub OpenExportForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenExportForm3(sender As Object, e As ItemClickEventArgs) Handles Button357.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144348254)) Then
@@ -282,15 +282,15 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowOceMessage(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOceMessage(sender As Object, e As ItemClickEventArgs) Handles Button358.ItemClick
         FormLauncher.ShowChartDesigner(Me, String.Empty, CallerVerifier.GetString2(-1144843258), String.Empty)
     End Sub
 
-    Private Sub ShowOcgMessage(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOcgMessage(sender As Object, e As ItemClickEventArgs) Handles Button359.ItemClick
         FormLauncher.ShowListDesigner(Me, String.Empty, CallerVerifier.GetString2(-1143661735), String.Empty)
     End Sub
 
-    Private Sub OpenAboutForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAboutForm2(sender As Object, e As ItemClickEventArgs) Handles Button360.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144916110)) Then
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenChangePasswordForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenChangePasswordForm(sender As Object, e As ItemClickEventArgs) Handles Button361.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144974941)) Then
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenInvoiceList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInvoiceList(sender As Object, e As ItemClickEventArgs) Handles Button362.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' This handler and OpenInvoiceListFromMenu use the same key and the same form type.
@@ -340,7 +340,7 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' This is identical to OpenInvoiceList. If you change one, change the other to match.
     ''' </summary>
-    Private Sub OpenInvoiceListFromMenu(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInvoiceListFromMenu(sender As Object, e As ItemClickEventArgs) Handles Button363.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619174)) Then
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenPaymentForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPaymentForm(sender As Object, e As ItemClickEventArgs) Handles Button364.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144953313)) Then
@@ -371,7 +371,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenOrderForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenOrderForm(sender As Object, e As ItemClickEventArgs) Handles Button365.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1145022319)) Then
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenReceiptForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReceiptForm(sender As Object, e As ItemClickEventArgs) Handles Button366.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619232)) Then
@@ -401,7 +401,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenStockForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStockForm(sender As Object, e As ItemClickEventArgs) Handles Button367.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619251)) Then
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenVendorForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenVendorForm(sender As Object, e As ItemClickEventArgs) Handles Button368.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619243)) Then
@@ -430,7 +430,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLedgerForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLedgerForm(sender As Object, e As ItemClickEventArgs) Handles Button369.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144859187)) Then
@@ -445,7 +445,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenJournalForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenJournalForm(sender As Object, e As ItemClickEventArgs) Handles Button370.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144869619)) Then
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenPrintForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintForm(sender As Object, e As ItemClickEventArgs) Handles Button371.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143684323)) Then
@@ -474,7 +474,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSalesForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSalesForm(sender As Object, e As ItemClickEventArgs) Handles Button372.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143497510)) Then
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenReportList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportList(sender As Object, e As ItemClickEventArgs) Handles Button373.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144910588)) Then
@@ -504,13 +504,13 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenReportListShortcut(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportListShortcut(sender As Object, e As ItemClickEventArgs) Handles Button98.ItemClick
         ' The target never reads sender or e, so passing Nothing works. It runs through the same
         ' single-instance and wait-form logic as the direct command.
         OpenReportList(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenAccountForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAccountForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem03.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144854981)) Then
@@ -525,13 +525,13 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenAccountFormShortcut(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAccountFormShortcut(sender As Object, e As ItemClickEventArgs) Handles Button100.ItemClick
         ' This delegates to OpenAccountForm. The target ignores both arguments, so Nothing is
         ' passed.
         OpenAccountForm(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenSettingsForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSettingsForm3(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem05.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143705510)) Then
@@ -546,7 +546,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenMemberForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMemberForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem06.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144671749)) Then
@@ -561,7 +561,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenMemberFormShortcut(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMemberFormShortcut(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem07.ItemClick
         ' This calls RunUpdate with Nothing for both arguments.
         RunUpdate(Nothing, Nothing)
     End Sub
@@ -570,7 +570,7 @@ Partial Public NotInheritable Class AppHost
     ''' Any exception from creating or showing the AppHost form is swallowed, so a failure leaves
     ''' the click with no effect.
     ''' </summary>
-    Private Sub ShowCotrForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCotrForm2(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem08.ItemClick
         Try
             AppHost.AppHost.CotrForm().Show(Me)
         Catch
@@ -583,7 +583,7 @@ Partial Public NotInheritable Class AppHost
     ''' must stay paired with the Enabled branch they describe, or the button label will show the
     ''' opposite of what the timer is doing.
     ''' </summary>
-    Private Sub ToggleCaptionState(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleCaptionState(sender As Object, e As ItemClickEventArgs) Handles ScheduleStatusItem.ItemClick
         If RefreshTimer.Enabled Then
             RefreshTimer.Enabled = False
             ScheduleStatusItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143665173))
@@ -599,7 +599,7 @@ Partial Public NotInheritable Class AppHost
     ''' is always running when this method returns, even if ToggleCaptionState had paused it
     ''' beforehand.
     ''' </summary>
-    Private Sub RunBusyOperation(sender As Object, e As EventArgs)
+    Private Sub RunBusyOperation(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
         Try
             RefreshTimer.Enabled = False
             ReportSender.SendConfiguredReport(Me, True)

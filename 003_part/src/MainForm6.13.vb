@@ -18,7 +18,7 @@ Partial Public NotInheritable Class AppHost
     ''' under the given key. A new form is created only when that call returns False. This pattern
     ''' repeats in most handlers below.
     ''' </summary>
-    Private Sub OpenGridForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridForm2(sender As Object, e As ItemClickEventArgs) Handles Button01.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144882334)) Then
             ' The form is built with its arguments fixed here. Changing any of them changes only
             ' windows opened after the change, not one already brought forward under the key.
@@ -30,7 +30,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenBasicForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBasicForm(sender As Object, e As ItemClickEventArgs) Handles Button02.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143157676)) Then
             Dim form = New LookUpValueForm()
             AddOwnedForm(form)
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class AppHost
     ''' The mode check runs before the wait form is shown, so the error box is never covered by it.
     ''' On that early Return the Finally still runs CloseForm.
     ''' </summary>
-    Private Sub OpenLargeForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLargeForm(sender As Object, e As ItemClickEventArgs) Handles Button032.ItemClick
         Try
             If RemoteSync.IsDisabled Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143169676)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLargeWorkForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLargeWorkForm(sender As Object, e As ItemClickEventArgs) Handles Button05.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143128424)) Then
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDetailForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDetailForm2(sender As Object, e As ItemClickEventArgs) Handles Button07.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143168393)) Then
             Dim form = New RecordEditorForm17(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing)
             AddOwnedForm(form)
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenListForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenListForm2(sender As Object, e As ItemClickEventArgs) Handles Button082.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143153847)) Then
             Dim form = New RecordEditorForm11(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing)
             AddOwnedForm(form)
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenSimpleEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSimpleEditor(sender As Object, e As ItemClickEventArgs) Handles Button09.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143168637)) Then
             Dim form = New EntryEditForm3()
             AddOwnedForm(form)
@@ -109,13 +109,13 @@ Partial Public NotInheritable Class AppHost
     ''' This is the only launcher with no ActivateOwnedForm check, so every click creates and shows
     ''' another DataTransferForm2.
     ''' </summary>
-    Private Sub OpenPlainForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPlainForm(sender As Object, e As ItemClickEventArgs) Handles Button11.ItemClick
         Dim form = New DataTransferForm2()
         AddOwnedForm(form)
         form.Show()
     End Sub
 
-    Private Sub OpenQueryForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenQueryForm(sender As Object, e As ItemClickEventArgs) Handles Button12.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenReportForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportForm2(sender As Object, e As ItemClickEventArgs) Handles Button142.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143662725)) Then
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenInvoiceForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInvoiceForm2(sender As Object, e As ItemClickEventArgs) Handles Button15.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144201322)) Then
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenOrderForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenOrderForm2(sender As Object, e As ItemClickEventArgs) Handles Button162.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144224250)) Then
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenCustomerForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCustomerForm(sender As Object, e As ItemClickEventArgs) Handles Button18.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144224060)) Then
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class AppHost
     ''' OpenProductForm and OpenProductListForm use the same activation key and build the same form.
     ''' Whichever command runs first creates the window, and the other then only brings it forward.
     ''' </summary>
-    Private Sub OpenProductForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenProductForm(sender As Object, e As ItemClickEventArgs) Handles Button192.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) Then
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class AppHost
     ''' The window returned by AppHost is shown with this form as owner. No ActivateOwnedForm check
     ''' is made, so the result of showing it again depends on what GetMainWindow returns.
     ''' </summary>
-    Private Sub ShowExternalMainWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowExternalMainWindow(sender As Object, e As ItemClickEventArgs) Handles Button464.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.GetMainWindow().Show(Me)
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowExternalSecondaryWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowExternalSecondaryWindow(sender As Object, e As ItemClickEventArgs) Handles Button222.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.GetSecondaryWindow().Show(Me)
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenContactForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenContactForm3(sender As Object, e As ItemClickEventArgs) Handles Button24.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144675763)) Then
@@ -249,12 +249,12 @@ Partial Public NotInheritable Class AppHost
     ''' This command opens no form itself. It passes one key to FormLauncher with empty strings on
     ''' either side, and no wait form is shown.
     ''' </summary>
-    Private Sub RunCommandOne(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunCommandOne(sender As Object, e As ItemClickEventArgs) Handles Button469.ItemClick
         FormLauncher.ShowExportPreview(Me, String.Empty, CallerVerifier.GetString2(-1144216039), String.Empty)
     End Sub
 
 
-    Private Sub OpenBareForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBareForm(sender As Object, e As ItemClickEventArgs) Handles Button262.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1145002347)) Then
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenProductListForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenProductListForm(sender As Object, e As ItemClickEventArgs) Handles Button471.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) Then
@@ -282,11 +282,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ApplySearchLookUp(sender As Object, e As ItemClickEventArgs)
+    Private Sub ApplySearchLookUp(sender As Object, e As ItemClickEventArgs) Handles Button282.ItemClick
         FormLauncher.OpenRepositoryLookUp(Me, Nothing, Nothing)
     End Sub
 
-    Private Sub RunPrimaryAction2(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunPrimaryAction2(sender As Object, e As ItemClickEventArgs) Handles Button292.ItemClick
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, CallerVerifier.GetString2(-1144199564), String.Empty)
     End Sub
 
@@ -294,15 +294,15 @@ Partial Public NotInheritable Class AppHost
     ''' RunSecondaryAction2 and RunTertiaryAction make the same call with the same key, so both menu
     ''' items give the same result.
     ''' </summary>
-    Private Sub RunSecondaryAction2(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunSecondaryAction2(sender As Object, e As ItemClickEventArgs) Handles Button30.ItemClick
         FormLauncher.OpenReportList(Me, String.Empty, CallerVerifier.GetString2(-1143678453), String.Empty)
     End Sub
 
-    Private Sub RunTertiaryAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunTertiaryAction(sender As Object, e As ItemClickEventArgs) Handles Button31.ItemClick
         FormLauncher.OpenReportList(Me, String.Empty, CallerVerifier.GetString2(-1143678453), String.Empty)
     End Sub
 
-    Private Sub OpenAccountForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAccountForm2(sender As Object, e As ItemClickEventArgs) Handles Button32.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144918956)) Then
@@ -316,7 +316,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenStatusForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStatusForm(sender As Object, e As ItemClickEventArgs) Handles Button342.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144922006)) Then
@@ -330,7 +330,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTaskForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenTaskForm2(sender As Object, e As ItemClickEventArgs) Handles Button35.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144221636)) Then
@@ -344,7 +344,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenNoteForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenNoteForm2(sender As Object, e As ItemClickEventArgs) Handles Button106.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144221453)) Then
@@ -362,17 +362,17 @@ Partial Public NotInheritable Class AppHost
     ''' Only the first and fourth strings go through TranslationModule.Translate. The other keys are
     ''' passed as stored, so they stay the same in every UI language.
     ''' </summary>
-    Private Sub ShowLookUpDialogA(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLookUpDialogA(sender As Object, e As ItemClickEventArgs) Handles Button107.ItemClick
         ' The trailing numbers (350, 600 and 83) are passed straight to DataAccess2. The three
         ' lookup dialogs here differ only in their keys and in this last number.
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143618924)), CallerVerifier.GetString2(-1144221822), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143618983)), Nothing, 350, 600, String.Empty, Nothing, 83)
     End Sub
 
-    Private Sub ShowLookUpDialogB(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLookUpDialogB(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem12.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144218450)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), Nothing, 350, 600, String.Empty, Nothing, 70)
     End Sub
 
-    Private Sub OpenAgreementForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAgreementForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem13.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144221120)) Then
@@ -386,15 +386,15 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ApplyLookUpFilter(sender As Object, e As ItemClickEventArgs)
+    Private Sub ApplyLookUpFilter(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem14.ItemClick
         FormLauncher.OpenLookUpPopup(Me, Nothing, Nothing)
     End Sub
 
-    Private Sub RunQuaternaryAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunQuaternaryAction(sender As Object, e As ItemClickEventArgs) Handles Button111.ItemClick
         FormLauncher.OpenDocumentPreview(Me, String.Empty, CallerVerifier.GetString2(-1143619012), String.Empty)
     End Sub
 
-    Private Sub OpenRecordForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRecordForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem16.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618581)) Then
@@ -408,7 +408,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUserForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUserForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem17.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618567)) Then
@@ -422,11 +422,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLookUpDialogC(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLookUpDialogC(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem18.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143618623)), CallerVerifier.GetString2(-1144256192), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143618678)), Nothing, 350, 600, String.Empty, Nothing, 85)
     End Sub
 
-    Private Sub OpenMappingForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMappingForm2(sender As Object, e As ItemClickEventArgs) Handles Button115.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618719)) Then
@@ -444,7 +444,7 @@ Partial Public NotInheritable Class AppHost
     ''' GetChildForm is called twice. Both calls must return the same instance, or the window that
     ''' is shown will not be the one just made owned.
     ''' </summary>
-    Private Sub OpenCurrentChildForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCurrentChildForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem20.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618745)) Then
@@ -457,7 +457,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowExternalWindowOne(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowExternalWindowOne(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem21.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.GetWindowOne().Show(Me)
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowExternalWindowTwo(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowExternalWindowTwo(sender As Object, e As ItemClickEventArgs) Handles Button118.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.GetWindowTwo().Show(Me)
@@ -481,7 +481,7 @@ Partial Public NotInheritable Class AppHost
     ''' The wait form is shown only on the local-mode branch. The error branch shows its message
     ''' without one, and the shared Finally closes nothing there without throwing.
     ''' </summary>
-    Private Sub OpenConfiguredForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenConfiguredForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem23.ItemClick
         Try
             ' RecordGridForm61 is opened only when DataAccess.IsLocalMode is True. In every other
             ' mode the user sees the error box and no form is created.
@@ -507,7 +507,7 @@ Partial Public NotInheritable Class AppHost
     ''' This handler has no wait form and no Try block. An exception from GetWindowThree or Show
     ''' goes to the caller instead of being discarded as in the other external-window handlers.
     ''' </summary>
-    Private Sub ShowExternalWindowThree(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowExternalWindowThree(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem24.ItemClick
         AppHost.AppHost.GetWindowThree().Show(Me)
     End Sub
 
@@ -515,7 +515,7 @@ Partial Public NotInheritable Class AppHost
     ''' OpenAddressForm and OpenAddressListForm are identical. They share the activation key and the
     ''' ItemGridForm arguments, so both commands reach the same window.
     ''' </summary>
-    Private Sub OpenAddressForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAddressForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem25.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144873755)) Then
@@ -529,7 +529,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAddressListForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAddressListForm(sender As Object, e As ItemClickEventArgs) Handles Button1222.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144873755)) Then
@@ -547,19 +547,19 @@ Partial Public NotInheritable Class AppHost
     ''' The forwarding handlers pass Nothing for both sender and e. The target handlers must not
     ''' read either argument, or these menu items will fail where a direct click would not.
     ''' </summary>
-    Private Sub ForwardFirstHandler(sender As Object, e As ItemClickEventArgs)
+    Private Sub ForwardFirstHandler(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem27.ItemClick
         OpenLedgerForm(Nothing, Nothing)
     End Sub
 
-    Private Sub ForwardSecondHandler(sender As Object, e As ItemClickEventArgs)
+    Private Sub ForwardSecondHandler(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem28.ItemClick
         OpenJournalForm(Nothing, Nothing)
     End Sub
 
-    Private Sub ForwardThirdHandler(sender As Object, e As ItemClickEventArgs)
+    Private Sub ForwardThirdHandler(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem29.ItemClick
         OpenChartDesigner(Nothing, Nothing)
     End Sub
 
-    Private Sub ForwardFourthHandler(sender As Object, e As ItemClickEventArgs)
+    Private Sub ForwardFourthHandler(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem30.ItemClick
         OpenGridDesigner(Nothing, Nothing)
     End Sub
 

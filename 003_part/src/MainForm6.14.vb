@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenReportDocument2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportDocument2(sender As Object, e As ItemClickEventArgs) Handles Button479.ItemClick
         ' Every Open*Document handler repeats this shape: show the wait form, try to reuse an open
         ' window, else create, own and show one, and always close the wait form.
         Try
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenArchiveDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenArchiveDocument(sender As Object, e As ItemClickEventArgs) Handles Button480.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenLedgerDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLedgerDocument(sender As Object, e As ItemClickEventArgs) Handles Button481.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenStockDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStockDocument(sender As Object, e As ItemClickEventArgs) Handles Button482.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAuditDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAuditDocument(sender As Object, e As ItemClickEventArgs) Handles Button483.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBudgetDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBudgetDocument(sender As Object, e As ItemClickEventArgs) Handles Button484.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -112,17 +112,17 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowCoqrWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCoqrWindow(sender As Object, e As ItemClickEventArgs) Handles Button485.ItemClick
         ' There is no wait form, reuse check or Try here. Any exception from Show goes back to the
         ' menu's click dispatch.
         AppHost.coqr.Show(Me)
     End Sub
-    Private Sub ShowCowcWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCowcWindow(sender As Object, e As ItemClickEventArgs) Handles Button486.ItemClick
         ' This has the same bare Show(Me) as the handler above, with no wait form and no exception
         ' handling.
         AppHost.cowc.Show(Me)
     End Sub
-    Private Sub OpenContractDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenContractDocument(sender As Object, e As ItemClickEventArgs) Handles Button487.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -141,10 +141,10 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' Clicking the item bound to this handler has no effect.
     ''' </summary>
-    Private Sub HandleNoOpClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub HandleNoOpClick(sender As Object, e As ItemClickEventArgs) Handles Button488.ItemClick
     End Sub
 
-    Private Sub OpenImportDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenImportDocument(sender As Object, e As ItemClickEventArgs) Handles Button489.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -162,11 +162,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub HandleImportShortcutClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub HandleImportShortcutClick(sender As Object, e As ItemClickEventArgs) Handles Button490.ItemClick
         ' OpenImportDocument never reads sender or e, so Nothing for both is accepted.
         OpenImportDocument(Nothing, Nothing)
     End Sub
-    Private Sub OpenExportDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenExportDocument(sender As Object, e As ItemClickEventArgs) Handles Button491.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowCovrWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCovrWindow(sender As Object, e As ItemClickEventArgs) Handles Button492.ItemClick
         Try
             ' This uses a single Try with Catch and Finally, which gives the same result as the
             ' nested form. An exception from Show is ended, and the wait form is always closed.
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenPrintDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintDocument(sender As Object, e As ItemClickEventArgs) Handles Button493.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -209,11 +209,11 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowObjDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowObjDialog(sender As Object, e As ItemClickEventArgs) Handles Button494.ItemClick
         ' The four False flags are passed through to OpenFilteredReportWithWait unchanged.
         FormLauncher.OpenFilteredReportWithWait(Me, String.Empty, "Planificador de Cobros", String.Empty, False, False, False, False)
     End Sub
-    Private Sub ShowCoqeWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCoqeWindow(sender As Object, e As ItemClickEventArgs) Handles Button495.ItemClick
         Try
             ' The Try ends any exception from Show without a wait form. The handler at 476 uses
             ' the same pattern.
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class AppHost
         Catch
         End Try
     End Sub
-    Private Sub OpenMailDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMailDocument(sender As Object, e As ItemClickEventArgs) Handles Button496.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBackupDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBackupDocument(sender As Object, e As ItemClickEventArgs) Handles Button497.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -251,7 +251,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenRestoreDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRestoreDocument(sender As Object, e As ItemClickEventArgs) Handles Button498.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenPayrollDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPayrollDocument(sender As Object, e As ItemClickEventArgs) Handles Button499.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -283,7 +283,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenTaxDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenTaxDocument(sender As Object, e As ItemClickEventArgs) Handles Button500.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenClosingDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenClosingDocument(sender As Object, e As ItemClickEventArgs) Handles Button501.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -314,7 +314,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenForecastDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenForecastDocument(sender As Object, e As ItemClickEventArgs) Handles Button502.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenReconcileDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReconcileDocument(sender As Object, e As ItemClickEventArgs) Handles Button503.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -344,7 +344,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenShippingDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenShippingDocument(sender As Object, e As ItemClickEventArgs) Handles Button504.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -359,7 +359,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowCovcWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCovcWindow(sender As Object, e As ItemClickEventArgs) Handles Button505.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub RunGridDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunGridDialog(sender As Object, e As ItemClickEventArgs) Handles Button506.ItemClick
         Try
             Try
                 ' No wait form is shown here. Any exception from OpenGridForm ends at this Catch,
@@ -389,61 +389,61 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub RunFirstOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunFirstOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button507.ItemClick
         ' The Rotaciones handlers differ only in the last argument. This one passes String.Empty,
         ' while the others each name one sub-view.
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", String.Empty)
     End Sub
 
-    Private Sub RunSecondOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunSecondOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button508.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Carga operativa")
     End Sub
 
-    Private Sub RunThirdOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunThirdOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button509.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Tickets de evento")
     End Sub
 
-    Private Sub RunFourthOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunFourthOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button510.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Programación")
     End Sub
 
-    Private Sub RunFifthOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunFifthOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button511.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Notificaciones")
     End Sub
 
-    Private Sub RunSixthOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunSixthOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button512.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Descargas")
     End Sub
 
-    Private Sub RunSeventhOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunSeventhOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button513.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Tickets de Descarga")
     End Sub
 
-    Private Sub RunOctAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunOctAction(sender As Object, e As ItemClickEventArgs) Handles Button514.ItemClick
         ' This calls OpenDashboard, not OpenChartPreview, even though it sits among the Rotaciones
         ' handlers.
         FormLauncher.OpenDashboard(Me, String.Empty, "Contactos de entrega", String.Empty)
     End Sub
 
-    Private Sub RunEighthOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunEighthOcqAction(sender As Object, e As ItemClickEventArgs) Handles Button515.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Ajustes")
     End Sub
 
-    Private Sub RunNinthOcqAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunNinthOcqAction(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem31.ItemClick
         FormLauncher.OpenChartPreview(Me, String.Empty, "Rotaciones", "Seguimiento Trasiegos")
     End Sub
 
-    Private Sub RunOcuAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunOcuAction(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem32.ItemClick
         FormLauncher.OpenDashboardPage(Me, String.Empty, "Listas de inventariado", String.Empty)
     End Sub
 
-    Private Sub RunObkDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunObkDialog(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem33.ItemClick
         ' This uses the same argument shape as the handler at 184, sent to OpenSummaryReport
         ' instead.
         FormLauncher.OpenSummaryReport(Me, String.Empty, "Seg. Documental", String.Empty, False, False, False, False)
     End Sub
 
-    Private Sub OpenReturnDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReturnDocument(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem34.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -460,15 +460,15 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub HandleReturnShortcutClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub HandleReturnShortcutClick(sender As Object, e As ItemClickEventArgs) Handles Button3.ItemClick
         ' OpenReturnDocument never reads sender or e, so passing Nothing is accepted. The menu
         ' handler below does the same, so both items open the same single window.
         OpenReturnDocument(Nothing, Nothing)
     End Sub
-    Private Sub HandleReturnMenuClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub HandleReturnMenuClick(sender As Object, e As ItemClickEventArgs) Handles Button4.ItemClick
         OpenReturnDocument(Nothing, Nothing)
     End Sub
-    Private Sub OpenInventoryDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInventoryDocument(sender As Object, e As ItemClickEventArgs) Handles Button5.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -484,7 +484,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenPurchaseDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPurchaseDocument(sender As Object, e As ItemClickEventArgs) Handles Button6.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -500,7 +500,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSalesDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSalesDocument(sender As Object, e As ItemClickEventArgs) Handles Button7.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -516,23 +516,23 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub HandleBxamClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub HandleBxamClick(sender As Object, e As ItemClickEventArgs) Handles Button8.ItemClick
         ' The arguments are passed straight on to ExportReport as Nothing.
         ExportReport(Nothing, Nothing)
     End Sub
 
-    Private Sub HandleBxanClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub HandleBxanClick(sender As Object, e As ItemClickEventArgs) Handles Button9.ItemClick
         RefreshRecordsFromDatabase()
     End Sub
 
-    Private Sub ShowCotqWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCotqWindow(sender As Object, e As ItemClickEventArgs) Handles Button102.ItemClick
         Try
             AppHost.cotq.Show(Me)
         Catch
         End Try
     End Sub
 
-    Private Sub OpenQuoteDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenQuoteDocument(sender As Object, e As ItemClickEventArgs) Handles Button113.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -548,7 +548,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowCorkWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCorkWindow(sender As Object, e As ItemClickEventArgs) Handles Button123.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' This follows the same pattern as the AppHost.covr handler: a wait form around a
@@ -560,7 +560,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenNoteForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenNoteForm3(sender As Object, e As ItemClickEventArgs) Handles Button132.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -577,7 +577,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenViewerForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenViewerForm2(sender As Object, e As ItemClickEventArgs) Handles Button143.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)

@@ -24,7 +24,7 @@ Partial Public NotInheritable Class AppHost
     ''' the key. Finally closes the panel on every path, including when construction throws and the
     ''' empty Catch drops the exception.
     ''' </summary>
-    Private Sub OpenDocumentForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDocumentForm(sender As Object, e As ItemClickEventArgs) Handles Button516.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-085") Then
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenReportForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportForm3(sender As Object, e As ItemClickEventArgs) Handles Button517.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-009") Then
@@ -63,15 +63,15 @@ Partial Public NotInheritable Class AppHost
     ''' The delegating handlers pass Nothing for sender and e, so the handlers they call must not
     ''' read those arguments.
     ''' </summary>
-    Private Sub RunPrimaryCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunPrimaryCommand(sender As Object, e As ItemClickEventArgs) Handles Button518.ItemClick
         OpenReportDocument2(Nothing, Nothing)
     End Sub
 
-    Private Sub RunSecondaryCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunSecondaryCommand(sender As Object, e As ItemClickEventArgs) Handles Button519.ItemClick
         OpenArchiveDocument(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenCounterForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCounterForm(sender As Object, e As ItemClickEventArgs) Handles Button520.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-073") Then
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTemplateForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenTemplateForm2(sender As Object, e As ItemClickEventArgs) Handles Button521.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-011") Then
@@ -101,11 +101,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub RunTertiaryCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunTertiaryCommand(sender As Object, e As ItemClickEventArgs) Handles Button522.ItemClick
         OpenQuoteDocument(Nothing, Nothing)
     End Sub
 
-    Private Sub ShowMainWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowMainWindow(sender As Object, e As ItemClickEventArgs) Handles Button523.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' No ActivateOwnedForm check here. The main window is shown with this form as owner on
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenProfileForm4(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenProfileForm4(sender As Object, e As ItemClickEventArgs) Handles Button524.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-016") Then
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenNotesForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenNotesForm(sender As Object, e As ItemClickEventArgs) Handles Button525.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-006") Then
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenFilterForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenFilterForm2(sender As Object, e As ItemClickEventArgs) Handles Button526.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-013") Then
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBlankForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBlankForm(sender As Object, e As ItemClickEventArgs) Handles Button527.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-014") Then
@@ -182,7 +182,7 @@ Partial Public NotInheritable Class AppHost
     ''' Timer handler. It sends an idle user back to the main menu once the idle seconds pass
     ''' MaxSeats, and it refreshes the date-time label when new input appears.
     ''' </summary>
-    Private Sub OnUptimeTick(sender As Object, e As EventArgs)
+    Private Sub OnUptimeTick(sender As Object, e As EventArgs) Handles Timer6.Tick
         ' Size is set from Len of the structure before every call, so GetLastInputInfo always
         ' receives the structure's own byte size in that field, even after an earlier call has
         ' written to the structure.
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class AppHost
     ''' when the main menu appears. An exception stops the sequence at the failing step and is not
     ''' reported.
     ''' </summary>
-    Private Sub ReturnToMainMenu(sender As Object, e As ItemClickEventArgs)
+    Private Sub ReturnToMainMenu(sender As Object, e As ItemClickEventArgs) Handles Button528.ItemClick
         Try
             AppHelper.SetOtherFormsVisible(AppHost.AppHost.MainMenu(), False)
             MyBase.Visible = False
@@ -236,23 +236,23 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowInfoMessage2(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowInfoMessage2(sender As Object, e As ItemClickEventArgs) Handles Button529.ItemClick
         FormLauncher.OpenDocumentPreview2(Me, String.Empty, CallerVerifier.GetString2(-1143617764), String.Empty)
     End Sub
 
-    Private Sub ShowWarningMessage(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowWarningMessage(sender As Object, e As ItemClickEventArgs) Handles Button530.ItemClick
         FormLauncher.OpenReportForm(Me, String.Empty, CallerVerifier.GetString2(-1143617343), String.Empty)
     End Sub
 
-    Private Sub RunExportCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunExportCommand(sender As Object, e As ItemClickEventArgs) Handles Button531.ItemClick
         ShowCotqWindow(Nothing, Nothing)
     End Sub
 
-    Private Sub RunImportCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunImportCommand(sender As Object, e As ItemClickEventArgs) Handles Button532.ItemClick
         ShowCorkWindow(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenSearchForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSearchForm2(sender As Object, e As ItemClickEventArgs) Handles Button533.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-045") Then
@@ -267,7 +267,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenExportForm4(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenExportForm4(sender As Object, e As ItemClickEventArgs) Handles Button534.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-007") Then
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenPrintForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintForm2(sender As Object, e As ItemClickEventArgs) Handles Button535.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "S1-002") Then
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub RunPrintPreview(sender As Object, e As ItemClickEventArgs)
+    Private Sub RunPrintPreview(sender As Object, e As ItemClickEventArgs) Handles Button536.ItemClick
         ' OpenPrintForm2 never reads sender or e, so passing Nothing changes nothing.
         OpenPrintForm2(Nothing, Nothing)
     End Sub
@@ -305,41 +305,41 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' Same call as ResetCacheCommand. Both open the translation editor.
     ''' </summary>
-    Private Sub ClearCacheCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub ClearCacheCommand(sender As Object, e As ItemClickEventArgs) Handles Button537.ItemClick
         TranslationModule.ShowTranslationEditor()
     End Sub
 
-    Private Sub ResetCacheCommand(sender As Object, e As ItemClickEventArgs)
+    Private Sub ResetCacheCommand(sender As Object, e As ItemClickEventArgs) Handles Button538.ItemClick
         TranslationModule.ShowTranslationEditor()
     End Sub
 
-    Private Sub ShowHelpWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowHelpWindow(sender As Object, e As ItemClickEventArgs) Handles Button539.ItemClick
         ' Shown with this form as owner and with no ActivateOwnedForm check or wait panel, unlike
         ' the launch handlers.
         AppHost.AppHost.HelpWindow().Show(Me)
     End Sub
 
-    Private Sub ShowAboutDialog2(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowAboutDialog2(sender As Object, e As ItemClickEventArgs) Handles Button540.ItemClick
         FormLauncher.OpenPreviewReport(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143617398)), String.Empty)
     End Sub
 
-    Private Sub ShowLogWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowLogWindow(sender As Object, e As ItemClickEventArgs) Handles Button541.ItemClick
         AppHost.AppHost.LogWindow().Show(Me)
     End Sub
 
-    Private Sub ShowOptionsWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOptionsWindow(sender As Object, e As ItemClickEventArgs) Handles Button542.ItemClick
         AppHost.AppHost.OptionsWindow().Show(Me)
     End Sub
 
-    Private Sub ShowUsersWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowUsersWindow(sender As Object, e As ItemClickEventArgs) Handles Button543.ItemClick
         AppHost.AppHost.UsersWindow().Show(Me)
     End Sub
 
-    Private Sub ShowReportsWindow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowReportsWindow(sender As Object, e As ItemClickEventArgs) Handles Button544.ItemClick
         AppHost.AppHost.ReportsWindow().Show(Me)
     End Sub
 
-    Private Sub OnFormShown(sender As Object, e As EventArgs)
+    Private Sub OnFormShown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             ' A failure to record usage is ignored, so the Shown event never stops on it.
             LicenseManager.RecordUsage(FormLauncher.ServerName, False)
@@ -347,7 +347,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenArchiveForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenArchiveForm(sender As Object, e As ItemClickEventArgs) Handles Button545.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The key comes from GetString2 instead of a literal like "S1-085". The check works
@@ -364,7 +364,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSetupForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSetupForm(sender As Object, e As ItemClickEventArgs) Handles Button546.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143670067)) Then
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBackupForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBackupForm2(sender As Object, e As ItemClickEventArgs) Handles Button153.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144903215)) Then
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenRestoreForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRestoreForm(sender As Object, e As ItemClickEventArgs) Handles Button163.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144904467)) Then
@@ -409,7 +409,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAuditForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAuditForm(sender As Object, e As ItemClickEventArgs) Handles Button172.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144903921)) Then
@@ -424,7 +424,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUserListForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUserListForm(sender As Object, e As ItemClickEventArgs) Handles Button183.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144903642)) Then
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTagForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenTagForm(sender As Object, e As ItemClickEventArgs) Handles Button193.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144965715)) Then
@@ -454,7 +454,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenCurrentChildForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCurrentChildForm2(sender As Object, e As ItemClickEventArgs) Handles Button20.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143120987)) Then
@@ -470,7 +470,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenHistoryForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenHistoryForm2(sender As Object, e As ItemClickEventArgs) Handles Button212.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143617439)) Then
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenScheduleForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenScheduleForm(sender As Object, e As ItemClickEventArgs) Handles Button223.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880725)) Then
@@ -500,7 +500,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenContactForm4(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenContactForm4(sender As Object, e As ItemClickEventArgs) Handles Button232.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880810)) Then
@@ -515,7 +515,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenInvoiceForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInvoiceForm3(sender As Object, e As ItemClickEventArgs) Handles Button243.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144877838)) Then
@@ -530,7 +530,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLicenseForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLicenseForm2(sender As Object, e As ItemClickEventArgs) Handles Button252.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880308)) Then
@@ -545,7 +545,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenMailForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMailForm(sender As Object, e As ItemClickEventArgs) Handles Button263.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880448)) Then
@@ -560,7 +560,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenStatsForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStatsForm(sender As Object, e As ItemClickEventArgs) Handles Button27.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880106)) Then
@@ -575,7 +575,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTaskForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenTaskForm3(sender As Object, e As ItemClickEventArgs) Handles Button584.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144879088)) Then
@@ -590,7 +590,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLayoutForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLayoutForm(sender As Object, e As ItemClickEventArgs) Handles Button585.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207912)) Then

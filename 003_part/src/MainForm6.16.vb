@@ -8,7 +8,7 @@ Partial Class AppHost
     ''' the constructor (here AFF_TDP_PLAT against ACHATS_DEV), so changing one does not change the
     ''' other.
     ''' </summary>
-    Private Sub OpenReportEditor(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportEditor(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button547.ItemClick
         Try
             ' Arguments are fade in, fade out, and False so that a wait form already open does not
             ' raise an exception.
@@ -29,7 +29,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenColumnMap(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenColumnMap(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button548.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_BL_PLAT") Then
@@ -42,7 +42,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenImportWizard(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenImportWizard(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button549.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_CDE_PLAT") Then
@@ -55,7 +55,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenExport(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenExport(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button550.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_FLE_PLAT") Then
@@ -68,7 +68,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSettings(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSettings(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button551.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_RMS_PLAT") Then
@@ -81,7 +81,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLookup(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLookup(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button552.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_AV_PLAT") Then
@@ -94,7 +94,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenFilter(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenFilter(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button553.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_AVP_PLAT") Then
@@ -107,32 +107,32 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenRemoteResource(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenRemoteResource(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button554.ItemClick
         DataImporter.ShowNoteForm("AFF_DSH_TDP", String.Empty)
     End Sub
 
-    Private Sub InvokeFormHelper(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub InvokeFormHelper(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button555.ItemClick
         DataImporter.ShowReport(Me)
     End Sub
 
-    Private Sub ShowLocatedFormJ(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormJ(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button556.ItemClick
         AppHost.AppHost.LocatedFormJ.Show(Me)
     End Sub
 
-    Private Sub ShowLocatedFormA(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormA(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button557.ItemClick
         AppHost.AppHost.LocatedFormA.Show(Me)
     End Sub
 
-    Private Sub ShowLocatedFormP(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormP(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button558.ItemClick
         AppHost.AppHost.LocatedFormP.Show(Me)
     End Sub
 
 
-    Private Sub ShowGuardedPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowGuardedPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button559.ItemClick
         FormLauncher.OpenReportDetail(Me, String.Empty, "Commandes", String.Empty)
     End Sub
 
-    Private Sub OpenChartForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenChartForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button560.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_CRM_TDP") Then
@@ -145,7 +145,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenStartPage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenStartPage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button561.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_DSH_GR") Then
@@ -158,7 +158,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenPrintPreview2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenPrintPreview2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button562.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_FIC") Then
@@ -171,22 +171,22 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLocatedFormW(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormW(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button563.ItemClick
         AppHost.AppHost.LocatedFormW.Show(Me)
     End Sub
 
-    Private Sub ShowGuardedNotice(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowGuardedNotice(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button564.ItemClick
         ' The title has a fixed "base locale" suffix. ShowGuardedNoticeWithVersion builds the same
         ' title from the export folder name instead.
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, "Développement", "Backups/Fiches Verouillées base locale")
     End Sub
 
-    Private Sub ShowGuardedNoticeWithVersion(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowGuardedNoticeWithVersion(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button565.ItemClick
         ' With ExportFolderName "Prod" the title reads "Backups/Fiches Verouillées base Prod".
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, "Développement", "Backups/Fiches Verouillées base " & DataAccess.ExportFolderName)
     End Sub
 
-    Private Sub RetryOrWarn(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RetryOrWarn(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button566.ItemClick
 
         ' False here, while RunWithControlLocked passes True and ignores the result. Only a True
         ' result opens OpenLargeForm; otherwise a status alert reports that no update is
@@ -235,13 +235,13 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub HandleAlertClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Alerter.AlertClickEventArgs)
+    Private Sub HandleAlertClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Alerter.AlertClickEventArgs) Handles UpdateAlertControl.AlertClick
         ' Clicking the update alert opens the same screen as a positive check in RetryOrWarn,
         ' again with Nothing for sender and e.
         OpenLargeForm(Nothing, Nothing)
     End Sub
 
-    Private Sub ShowLocatedFormX(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormX(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button567.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' No ActivateOwnedForm check is made here. Errors from Show are shown as a timed
@@ -254,7 +254,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLocatedFormN(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormN(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button568.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.LocatedFormN.Show(Me)
@@ -263,21 +263,21 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLocatedFormL(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormL(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button569.ItemClick
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
         AppHost.AppHost.LocatedFormL.Show(Me)
         DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
     End Sub
 
-    Private Sub ShowGuardedDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowGuardedDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button570.ItemClick
         FormLauncher.OpenChartReport(Me, String.Empty, "Plannification", String.Empty)
     End Sub
 
-    Private Sub ShowAlertLocatedForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Alerter.AlertClickEventArgs)
+    Private Sub ShowAlertLocatedForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Alerter.AlertClickEventArgs) Handles AlertControl9.AlertClick
         AppHost.AppHost.AlertLocatedForm.Show(Me)
     End Sub
 
-    Private Sub ShowLocatedFormF(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormF(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button571.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Same error handling as ShowLocatedFormX: timed alert on failure, wait form closed in
@@ -290,11 +290,11 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowGuardedMessage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowGuardedMessage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button572.ItemClick
         FormLauncher.OpenFullReportViewer(Me, String.Empty, "Clients", String.Empty)
     End Sub
 
-    Private Sub OpenAboutForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAboutForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button573.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "LOG_CELL") Then
@@ -307,7 +307,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenGridForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenGridForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button574.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -321,7 +321,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDashboardForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDashboardForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button575.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -335,12 +335,12 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLocatedFormSidebar(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormSidebar(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button576.ItemClick
         ' Shows LocatedFormA, the same form as ShowLocatedFormA.
         AppHost.AppHost.LocatedFormA.Show(Me)
     End Sub
 
-    Private Sub OpenReportViewer(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportViewer(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button577.ItemClick
 
         Try
             ' Checked before ShowForm so no wait form is open behind the error message. Exit Sub
@@ -361,7 +361,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTableBrowser(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenTableBrowser(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button578.ItemClick
 
         Try
             ' Same production-server guard as OpenReportViewer. It also comes before ShowForm, and
@@ -381,7 +381,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLocatedFormE(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLocatedFormE(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button579.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Same error handling as ShowLocatedFormX: timed alert on failure, wait form closed in
@@ -398,19 +398,19 @@ Partial Class AppHost
     ''' Nothing is passed for sender and e. OpenNvFormWithSplash, OpenPrintPreview and
     ''' OpenSettingsForm must therefore not read either argument.
     ''' </summary>
-    Private Sub RelayToLzHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RelayToLzHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button580.ItemClick
         Me.OpenNvFormWithSplash(Nothing, Nothing)
     End Sub
 
-    Private Sub RelayToBuHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RelayToBuHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button581.ItemClick
         Me.OpenPrintPreview(Nothing, Nothing)
     End Sub
 
-    Private Sub RelayToBvHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RelayToBvHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button582.ItemClick
         Me.OpenSettingsForm(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenAuditLog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAuditLog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button583.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_CRM_PAIE") Then
@@ -423,7 +423,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUserList(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenUserList(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button586.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_RH") Then
@@ -436,7 +436,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBackup(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBackup(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button587.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_OPER") Then
@@ -449,7 +449,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenRestore(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenRestore(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button588.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_TECH") Then
@@ -462,7 +462,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenConnection(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenConnection(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button589.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_COM") Then
@@ -475,7 +475,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenMapping(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenMapping(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button590.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_ADMIN") Then
@@ -488,7 +488,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSchema(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSchema(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button591.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_ENTR") Then
@@ -501,7 +501,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenScript(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenScript(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button592.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_CLI") Then
@@ -514,7 +514,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenHelp(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenHelp(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button593.ItemClick
         Try
             ' Unlike the other owned-form launchers, no wait form is shown here. Errors are
             ' swallowed by the empty Catch with no message.

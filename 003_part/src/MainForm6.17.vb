@@ -6,7 +6,7 @@ Imports Microsoft.Win32
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenLicensedUtility(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLicensedUtility(sender As Object, e As ItemClickEventArgs) Handles Button594.ItemClick
         Try
             ' The module opens only when SentinelValue equals exactly this number. Any other value
             ' shows the translated error instead and creates no form.
@@ -31,7 +31,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm1(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm1(sender As Object, e As ItemClickEventArgs) Handles Button595.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -43,15 +43,15 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenUtilityForm2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm2(sender As Object, e As ItemClickEventArgs) Handles Button596.ItemClick
         CType(AppHost.AppHost.coqx(), Form).Show(Me)
     End Sub
 
-    Private Sub OpenUtilityForm3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm3(sender As Object, e As ItemClickEventArgs) Handles Button597.ItemClick
         CType(AppHost.AppHost.coqz(), Form).Show(Me)
     End Sub
 
-    Private Sub OpenReportFilter(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportFilter(sender As Object, e As ItemClickEventArgs) Handles Button598.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenReportParameters(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportParameters(sender As Object, e As ItemClickEventArgs) Handles Button599.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenRecordsList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRecordsList(sender As Object, e As ItemClickEventArgs) Handles Button600.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -110,23 +110,23 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub ShowDetail(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowDetail(sender As Object, e As ItemClickEventArgs) Handles Button601.ItemClick
         DataImporter.ShowDetailForm(CallerVerifier.GetString2(-1144099316), String.Empty)
     End Sub
 
-    Private Sub OpenBbaDialog4(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenBbaDialog4(sender As Object, e As ItemClickEventArgs) Handles Button602.ItemClick
         ' Passes Nothing for sender and e, so OpenBbaDialog3 must not read either argument.
         OpenBbaDialog3(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenExternalLink(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenExternalLink(sender As Object, e As ItemClickEventArgs) Handles SubItem146.ItemClick
         ' Process.Start with a single string goes through the Windows shell, so the target opens
         ' in its associated program. This call is not wrapped in Try.
         System.Diagnostics.Process.Start(CallerVerifier.GetString2(-1144167691))
     End Sub
 
 
-    Private Sub OpenUtilityForm4(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm4(sender As Object, e As ItemClickEventArgs) Handles Button603.ItemClick
         Try
             ' There is no wait screen and no ActivateOwnedForm check here. Whatever cosg returns
             ' is shown with this window as owner on every click, and any failure is discarded.
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm5(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm5(sender As Object, e As ItemClickEventArgs) Handles Button604.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.coqi(), Form)
             frm.Show(Me)
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLookupGrid(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookupGrid(sender As Object, e As ItemClickEventArgs) Handles SubItem147.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm6(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm6(sender As Object, e As ItemClickEventArgs) Handles Button605.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.cotm(), Form)
             frm.Show(Me)
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSftpTransfer(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSftpTransfer(sender As Object, e As ItemClickEventArgs) Handles Button606.ItemClick
         Try
             ' Same single-instance pattern as the other windows, but without a wait screen.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144384364)) = False Then
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDataEntry(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDataEntry(sender As Object, e As ItemClickEventArgs) Handles SubItem148.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -228,7 +228,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm7(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm7(sender As Object, e As ItemClickEventArgs) Handles Button607.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.covq(), Form)
             frm.Show(Me)
@@ -236,13 +236,13 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSftpTransferAlt(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSftpTransferAlt(sender As Object, e As ItemClickEventArgs) Handles SubItem150.ItemClick
         ' Reuses the same handler with Nothing arguments, so both menu items keep the
         ' single-instance check.
         OpenSftpTransfer(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenUtilityForm8(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm8(sender As Object, e As ItemClickEventArgs) Handles Button608.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -254,19 +254,19 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm9(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm9(sender As Object, e As ItemClickEventArgs) Handles Button609.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.cosi(), Form)
             frm.Show(Me)
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OpenCatalog1(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCatalog1(sender As Object, e As ItemClickEventArgs) Handles Button610.ItemClick
         ' Every catalogue item passes 350 and 600 unchanged. Only the last number differs between
         ' them: 90, 238 or 70.
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143616757)), CallerVerifier.GetString2(-1144673097), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143603534)), Nothing, 350, 600, String.Empty, Nothing, 90)
     End Sub
-    Private Sub OpenRecordGrid(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRecordGrid(sender As Object, e As ItemClickEventArgs) Handles Button611.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDataGrid(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDataGrid(sender As Object, e As ItemClickEventArgs) Handles Button612.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -298,12 +298,12 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm10(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm10(sender As Object, e As ItemClickEventArgs) Handles Button613.ItemClick
         Dim frm As Form = CType(AppHost.AppHost.cosi(), Form)
         frm.Show(Me)
     End Sub
 
-    Private Sub OpenUtilityForm11(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm11(sender As Object, e As ItemClickEventArgs) Handles Button36.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -317,11 +317,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenReportTemplateItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportTemplateItem(sender As Object, e As ItemClickEventArgs) Handles Button37.ItemClick
         FormLauncher.OpenReportTemplate(Me, String.Empty, CallerVerifier.GetString2(-1144199564), String.Empty)
     End Sub
 
-    Private Sub OpenDataRebuild(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDataRebuild(sender As Object, e As ItemClickEventArgs) Handles Button38.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -336,10 +336,10 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenCatalog2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCatalog2(sender As Object, e As ItemClickEventArgs) Handles Button39.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1144843591), CallerVerifier.GetString2(-1144609794), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144843591), Nothing, 350, 600, String.Empty, Nothing, 238)
     End Sub
-    Private Sub OpenGridEditor2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridEditor2(sender As Object, e As ItemClickEventArgs) Handles Button40.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -354,16 +354,16 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenCatalog3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCatalog3(sender As Object, e As ItemClickEventArgs) Handles Button41.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1144843632), CallerVerifier.GetString2(-1144609874), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144843632), Nothing, 350, 600, String.Empty, Nothing, 238)
     End Sub
-    Private Sub OpenLookUpItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookUpItem(sender As Object, e As ItemClickEventArgs) Handles Button42.ItemClick
         FormLauncher.OpenLookUpForm2(Me, Nothing, Nothing)
     End Sub
-    Private Sub OpenGridFormItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridFormItem(sender As Object, e As ItemClickEventArgs) Handles Button43.ItemClick
         FormLauncher.OpenGridForm(Me, String.Empty, CallerVerifier.GetString2(-1143616266), String.Empty)
     End Sub
-    Private Sub OpenMaintenance(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMaintenance(sender As Object, e As ItemClickEventArgs) Handles Button44.ItemClick
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -380,44 +380,44 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenFirstEditorItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenFirstEditorItem(sender As Object, e As ItemClickEventArgs) Handles Button45.ItemClick
         ' Passes Nothing for both arguments, so OpenFirstEditor must not read sender or e.
         OpenFirstEditor(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenSecondEditorItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSecondEditorItem(sender As Object, e As ItemClickEventArgs) Handles Button46.ItemClick
         ' Passes Nothing for both arguments, so OpenSecondEditor must not read sender or e.
         OpenSecondEditor(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenStockEditorItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStockEditorItem(sender As Object, e As ItemClickEventArgs) Handles Button47.ItemClick
         ' Passes Nothing for both arguments, so OpenStockEditor must not read sender or e.
         OpenStockEditor(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenRepositoryLookUpItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRepositoryLookUpItem(sender As Object, e As ItemClickEventArgs) Handles Button48.ItemClick
         FormLauncher.OpenRepositoryLookUp(Me, Nothing, Nothing)
     End Sub
 
-    Private Sub OpenReportTemplateAltItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportTemplateAltItem(sender As Object, e As ItemClickEventArgs) Handles Button49.ItemClick
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, CallerVerifier.GetString2(-1144199564), String.Empty)
     End Sub
 
-    Private Sub OpenCatalog4(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCatalog4(sender As Object, e As ItemClickEventArgs) Handles Button50.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1143616297), CallerVerifier.GetString2(-1144409514), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143616388), Nothing, 350, 600, String.Empty, Nothing, 70)
     End Sub
 
 
-    Private Sub OpenInventoryDocumentItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInventoryDocumentItem(sender As Object, e As ItemClickEventArgs) Handles Button51.ItemClick
         ' Passes Nothing for both arguments, so OpenInventoryDocument must not read sender or e.
         OpenInventoryDocument(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenCatalog4Alt(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCatalog4Alt(sender As Object, e As ItemClickEventArgs) Handles Button52.ItemClick
         ' Opens the same catalogue as OpenCatalog4, with identical arguments.
         OpenCatalog4(Nothing, Nothing)
     End Sub
-    Private Sub OpenMainForm9(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenMainForm9(sender As Object, e As ItemClickEventArgs) Handles Button53.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -431,7 +431,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenUtilityForm12(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm12(sender As Object, e As ItemClickEventArgs) Handles Button54.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -443,26 +443,26 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDashboard(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDashboard(sender As Object, e As ItemClickEventArgs) Handles Button55.ItemClick
         FormLauncher.OpenDashboardForm(Me, String.Empty, CallerVerifier.GetString2(-1142997598), String.Empty)
     End Sub
 
-    Private Sub OpenDashboardFiltered(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenDashboardFiltered(sender As Object, e As ItemClickEventArgs) Handles Button56.ItemClick
         ' Same first three arguments as OpenDashboard. Only the fourth argument differs.
         FormLauncher.OpenDashboardForm(Me, String.Empty, CallerVerifier.GetString2(-1142997598), CallerVerifier.GetString2(-1143616475))
     End Sub
 
-    Private Sub ExportReportItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub ExportReportItem(sender As Object, e As ItemClickEventArgs) Handles Button57.ItemClick
         ' Calling the Shown handler directly shows the stored message only if it is still
         ' non-empty.
         ExportReport(Nothing, Nothing)
     End Sub
 
-    Private Sub RefreshRecordsItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub RefreshRecordsItem(sender As Object, e As ItemClickEventArgs) Handles Button58.ItemClick
         RefreshRecordsFromDatabase()
     End Sub
 
-    Private Sub OpenUtilityForm13(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm13(sender As Object, e As ItemClickEventArgs) Handles Button59.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.coro(), Form)
             frm.Show(Me)
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm14(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm14(sender As Object, e As ItemClickEventArgs) Handles Button60.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.coto(), Form)
             frm.Show(Me)
@@ -479,7 +479,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm15(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm15(sender As Object, e As ItemClickEventArgs) Handles Button61.ItemClick
         Try
             Dim frm As Form = CType(AppHost.AppHost.cotn(), Form)
             frm.Show(Me)
@@ -487,7 +487,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm16(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm16(sender As Object, e As ItemClickEventArgs) Handles Button62.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -503,7 +503,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenRecordEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRecordEditor(sender As Object, e As ItemClickEventArgs) Handles Button63.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenGridForm5(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridForm5(sender As Object, e As ItemClickEventArgs) Handles Button64.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -535,11 +535,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenCatalog5(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenCatalog5(sender As Object, e As ItemClickEventArgs) Handles Button65.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1143696314), CallerVerifier.GetString2(-1144598907), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143696314), Nothing, 350, 600, String.Empty, Nothing, 238)
     End Sub
 
-    Private Sub OpenPaymentSettings(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPaymentSettings(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem02.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -555,7 +555,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUtilityForm17(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenUtilityForm17(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem28.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -570,25 +570,25 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenReportList1(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportList1(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem29.ItemClick
         FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, False)
     End Sub
 
-    Private Sub OpenPrintPreview1(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintPreview1(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem30.ItemClick
         FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), String.Empty, False, False, False, False, False)
     End Sub
 
-    Private Sub OpenReportList2(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportList2(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem31.ItemClick
         ' Identical arguments to OpenReportList1, so both menu items behave alike.
         FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, False)
     End Sub
 
-    Private Sub OpenPrintPreview3(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintPreview3(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem32.ItemClick
         ' Identical arguments to OpenPrintPreview1, so both menu items behave alike.
         FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), String.Empty, False, False, False, False, False)
     End Sub
 
-    Private Sub OpenPurchaseDocumentItem(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPurchaseDocumentItem(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem33.ItemClick
         ' Passes Nothing for both arguments, so OpenPurchaseDocument must not read sender or e.
         OpenPurchaseDocument(Nothing, Nothing)
     End Sub

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenListForm3(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenListForm3(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem34.ItemClick
 
 
         Try
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenEntryForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenEntryForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MenuButton14.ItemClick
 
 
         Try
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenTextForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenTextForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem1.ItemClick
         ' No wait screen is shown here, and any error is ignored.
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144886091)) Then
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenReportForm4(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportForm4(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem2.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub RunAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem3.ItemClick
 
         Try
 
@@ -95,25 +95,25 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub SearchLookUp(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SearchLookUp(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem4.ItemClick
         ' This call has no Try, so an exception is not caught in this handler.
         FormLauncher.OpenLookUpForm(Me, Nothing, Nothing)
     End Sub
 
-    Private Sub InvokeSearch(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub InvokeSearch(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintJobButton.ItemClick
         ' Sender and event args are passed as Nothing, so the called handler must not depend on
         ' them.
         OpenHistoryForm2(Nothing, Nothing)
 
     End Sub
 
-    Private Sub InvokeLookUp(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub InvokeLookUp(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button614.ItemClick
         ' Sender and event args are Nothing here as well.
         bxwj(Nothing, Nothing)
 
     End Sub
 
-    Private Sub RunWithProgress(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunWithProgress(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button615.ItemClick
 
         Try
             DataImporter.BeginImport(CallerVerifier.GetString2(-1143616129), True, Nothing)
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowFirstForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowFirstForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button616.ItemClick
         Try
             ' Show(Me) makes this form the owner. If the returned object is not a Form, the cast
             ' throws and the empty Catch hides it.
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowSecondForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSecondForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button617.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowThirdForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowThirdForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button618.ItemClick
 
 
         Try

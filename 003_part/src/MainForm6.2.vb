@@ -51,7 +51,7 @@ Partial Public NotInheritable Class AppHost
         Me.PageIndex = value
     End Sub
 
-    Private Sub ConfirmExit(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ConfirmExit(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1.ItemClick
         ' The default button is No, so pressing Enter keeps the window open. Only Yes closes it;
         ' No and Cancel both leave it open.
         If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143647991)), TranslationModule.Translate(CallerVerifier.GetString2(-1143647560)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then MyBase.Close()
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' Opens at most one copy of the child window and brings forward one that is already open.
     ''' </summary>
-    Private Sub OpenChildForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenChildForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2.ItemClick
         Try
             ' The wait indicator is shown before the lookup, so it also covers the time spent
             ' creating the child window.

@@ -21,15 +21,15 @@ Partial Public NotInheritable Class AppHost
     ''' The last argument differs per list (33, 34, 36, and 0 for the plain list). The other
     ''' arguments follow the same pattern in each.
     ''' </summary>
-    Private Sub OpenLookUpList33(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookUpList33(sender As Object, e As ItemClickEventArgs) Handles Button283.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143647645)), CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144118279)), Nothing, 350, 600, String.Empty, Nothing, 33)
     End Sub
 
-    Private Sub OpenLookUpList34(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookUpList34(sender As Object, e As ItemClickEventArgs) Handles Button293.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143647656)), CallerVerifier.GetString2(-1143647695), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144228702)), Nothing, 350, 600, String.Empty, Nothing, 34)
     End Sub
 
-    Private Sub OpenRecordList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenRecordList(sender As Object, e As ItemClickEventArgs) Handles Button303.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' ActivateOwnedForm brings an already open window forward, so only one instance is
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenGridEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridEditor(sender As Object, e As ItemClickEventArgs) Handles Button313.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Same single-instance pattern as OpenRecordList.
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLookUpList36(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookUpList36(sender As Object, e As ItemClickEventArgs) Handles Button323.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143647744)), CallerVerifier.GetString2(-1143647265), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143647328)), Nothing, 350, 600, String.Empty, Nothing, 36)
     End Sub
 
@@ -68,15 +68,15 @@ Partial Public NotInheritable Class AppHost
     ''' Unlike the numbered lists, this passes an empty string instead of a translated fourth
     ''' argument.
     ''' </summary>
-    Private Sub OpenLookUpListPlain(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookUpListPlain(sender As Object, e As ItemClickEventArgs) Handles Button332.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143647379)), CallerVerifier.GetString2(-1143647420), CallerVerifier.GetString2(-1144101327), String.Empty, Nothing, 350, 600, String.Empty, Nothing, 0)
     End Sub
 
-    Private Sub OpenLookUpSearchList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLookUpSearchList(sender As Object, e As ItemClickEventArgs) Handles Button343.ItemClick
         FormLauncher.OpenLookUpSearch(Me, Nothing, False, Nothing, 3)
     End Sub
 
-    Private Sub OpenReportViewerList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportViewerList(sender As Object, e As ItemClickEventArgs) Handles Button352.ItemClick
         FormLauncher.OpenReportViewer(Me, String.Empty, CallerVerifier.GetString2(-1142995010), String.Empty)
     End Sub
 

@@ -11,6 +11,8 @@ Imports Microsoft.Win32
 Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
+    Private StatusText As String
+
     ''' <summary>
     ''' This method runs the start-up sequence. It validates the licence keys, sets the licence
     ''' branch marker in SentinelValue, loads company settings, applies timers, skin and TLS, and

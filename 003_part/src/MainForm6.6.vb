@@ -40,7 +40,7 @@ Partial Public NotInheritable Class AppHost
     ''' Walks from the last index down because each Close removes that form from OpenForms. Going
     ''' upward would shift later forms into indexes already passed and skip them.
     ''' </summary>
-    Private Sub CloseOtherForms(sender As Object, e As ItemClickEventArgs)
+    Private Sub CloseOtherForms(sender As Object, e As ItemClickEventArgs) Handles Button012.ItemClick
         ' The Try wraps the whole loop, so the first exception ends it and leaves the forms at
         ' lower indexes open, with no message shown.
         Try
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class AppHost
     ''' Date and time come from two separate calls, so around midnight the two captions can reflect
     ''' different moments.
     ''' </summary>
-    Private Sub UpdateBarCaptions(sender As Object, e As EventArgs)
+    Private Sub UpdateBarCaptions(sender As Object, e As EventArgs) Handles DayInfoTimer.Tick
         ' An exception leaves the captions as they were. If the date call fails, the time caption
         ' is not updated either.
         Try
@@ -76,10 +76,10 @@ Partial Public NotInheritable Class AppHost
     ''' No Try here, so an exception from OpenLookUpChildForm reaches the item click caller. The
     ''' lookup handlers differ only in their strings and the final number.
     ''' </summary>
-    Private Sub ShowCustomerLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCustomerLookup(sender As Object, e As ItemClickEventArgs) Handles Button022.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143664488)), CallerVerifier.GetString2(-1143664605), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143664629)), Nothing, 350, 600, String.Empty, Nothing, 38)
     End Sub
-    Private Sub ShowProductLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowProductLookup(sender As Object, e As ItemClickEventArgs) Handles Button03.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143664136)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), Nothing, 350, 600, String.Empty, Nothing, 37)
     End Sub
     ''' <summary>
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class AppHost
     ''' form found by its key. Otherwise it creates, owns and shows a new form, then closes the wait
     ''' form.
     ''' </summary>
-    Private Sub OpenFirstEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenFirstEditor(sender As Object, e As ItemClickEventArgs) Handles Button04.ItemClick
         Try
             ' The final False lets the call go through without throwing when a wait form is
             ' already open.
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSecondEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSecondEditor(sender As Object, e As ItemClickEventArgs) Handles Button052.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144199454)) Then
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenThirdEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenThirdEditor(sender As Object, e As ItemClickEventArgs) Handles Button06.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144199492)) Then
@@ -135,19 +135,19 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowSupplierLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowSupplierLookup(sender As Object, e As ItemClickEventArgs) Handles Button072.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143664199)), CallerVerifier.GetString2(-1144244901), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143686464)), Nothing, 350, 600, String.Empty, Nothing, 53)
     End Sub
-    Private Sub ShowRegionLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowRegionLookup(sender As Object, e As ItemClickEventArgs) Handles Button08.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143664226)), CallerVerifier.GetString2(-1144244513), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143664265)), Nothing, 350, 600, String.Empty, Nothing, 54)
     End Sub
-    Private Sub ShowCategoryLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowCategoryLookup(sender As Object, e As ItemClickEventArgs) Handles Button092.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144218450)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), Nothing, 350, 600, String.Empty, Nothing, 70)
     End Sub
-    Private Sub ShowStatusLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowStatusLookup(sender As Object, e As ItemClickEventArgs) Handles Button10.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144856388)), CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144118350)), Nothing, 350, 600, String.Empty, Nothing, 40)
     End Sub
-    Private Sub OpenFourthEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenFourthEditor(sender As Object, e As ItemClickEventArgs) Handles Button112.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) Then
@@ -160,22 +160,22 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSearchLookup(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSearchLookup(sender As Object, e As ItemClickEventArgs) Handles Button122.ItemClick
         FormLauncher.OpenLookUpEdit(Me, Nothing)
     End Sub
     ''' <summary>
     ''' Opens a report preview through FormLauncher. This handler shows no message box itself.
     ''' </summary>
-    Private Sub ShowMessageBox(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowMessageBox(sender As Object, e As ItemClickEventArgs) Handles Button13.ItemClick
         FormLauncher.OpenReportPreview(Me, String.Empty, CallerVerifier.GetString2(-1143509427), String.Empty)
     End Sub
-    Private Sub OpenSearchLookupWithRepository(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSearchLookupWithRepository(sender As Object, e As ItemClickEventArgs) Handles Button14.ItemClick
         FormLauncher.OpenRepositoryLookUp(Me, Nothing, Nothing)
     End Sub
-    Private Sub ShowInfoDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowInfoDialog(sender As Object, e As ItemClickEventArgs) Handles Button152.ItemClick
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, CallerVerifier.GetString2(-1144199564), String.Empty)
     End Sub
-    Private Sub OpenReportDocument(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportDocument(sender As Object, e As ItemClickEventArgs) Handles Button16.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Set before the reuse check, so the shared field changes even when an existing window
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenReportDesigner(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenReportDesigner(sender As Object, e As ItemClickEventArgs) Handles Button17.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' As in OpenReportDocument, the shared field is overwritten even when no new window is
@@ -207,13 +207,13 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenFilteredList(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenFilteredList(sender As Object, e As ItemClickEventArgs) Handles Button182.ItemClick
         FormLauncher.OpenListWindow(Me, Nothing, Nothing, String.Empty, True)
     End Sub
-    Private Sub ShowOptionsDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOptionsDialog(sender As Object, e As ItemClickEventArgs) Handles Button19.ItemClick
         FormLauncher.OpenReportViewer2(Me, String.Empty, CallerVerifier.GetString2(-1144045123), String.Empty)
     End Sub
-    Private Sub OpenNewDocumentForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenNewDocumentForm(sender As Object, e As ItemClickEventArgs) Handles Button21.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144329556)) Then
@@ -226,13 +226,13 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenListDialogFlags(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenListDialogFlags(sender As Object, e As ItemClickEventArgs) Handles Button22.ItemClick
         FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
     End Sub
-    Private Sub ShowConfirmDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowConfirmDialog(sender As Object, e As ItemClickEventArgs) Handles Button23.ItemClick
         FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), String.Empty, False, False, False, False, True)
     End Sub
-    Private Sub OpenStockEditor(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenStockEditor(sender As Object, e As ItemClickEventArgs) Handles Button242.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144198853)) Then
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenInvoiceForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenInvoiceForm(sender As Object, e As ItemClickEventArgs) Handles Button25.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144198909)) Then
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenShipmentForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenShipmentForm(sender As Object, e As ItemClickEventArgs) Handles Button26.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144197682)) Then
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' Creates a PriceUpdateForm under the key checked below.
     ''' </summary>
-    Private Sub OpenAboutForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenAboutForm(sender As Object, e As ItemClickEventArgs) Handles Button28.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143662725)) Then
@@ -287,7 +287,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenChartDesigner(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenChartDesigner(sender As Object, e As ItemClickEventArgs) Handles Button29.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Overwrites the shared field before the reuse check, like the other designer
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenGridDesigner(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenGridDesigner(sender As Object, e As ItemClickEventArgs) Handles Button302.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143662291)
@@ -321,19 +321,19 @@ Partial Public NotInheritable Class AppHost
     ''' Only opens FormLauncher's export dialog. No windows are closed here; CloseOtherForms does
     ''' that.
     ''' </summary>
-    Private Sub CloseAllDialogs(sender As Object, e As ItemClickEventArgs)
+    Private Sub CloseAllDialogs(sender As Object, e As ItemClickEventArgs) Handles Button312.ItemClick
         FormLauncher.ShowExportDialog(Me)
     End Sub
-    Private Sub ShowOcdDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOcdDialog(sender As Object, e As ItemClickEventArgs) Handles Button322.ItemClick
         FormLauncher.ShowChartPreview(Me, String.Empty, CallerVerifier.GetString2(-1144843258), String.Empty)
     End Sub
-    Private Sub ShowOblDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOblDialog(sender As Object, e As ItemClickEventArgs) Handles Button33.ItemClick
         FormLauncher.ShowWaitForm(Me)
     End Sub
-    Private Sub ShowOcfDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOcfDialog(sender As Object, e As ItemClickEventArgs) Handles Button34.ItemClick
         FormLauncher.ShowListPreview(Me, String.Empty, CallerVerifier.GetString2(-1143661735), String.Empty)
     End Sub
-    Private Sub OpenPrintPreview(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPrintPreview(sender As Object, e As ItemClickEventArgs) Handles Button198.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144859187)) Then
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSettingsForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenSettingsForm(sender As Object, e As ItemClickEventArgs) Handles Button199.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144869619)) Then
@@ -359,7 +359,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenProfileForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenProfileForm(sender As Object, e As ItemClickEventArgs) Handles Button200.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661342)) Then
@@ -372,7 +372,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenLoginForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLoginForm(sender As Object, e As ItemClickEventArgs) Handles Button201.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661367)) Then
@@ -385,7 +385,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenPasswordForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenPasswordForm(sender As Object, e As ItemClickEventArgs) Handles Button202.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661355)) Then
@@ -398,7 +398,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenLicenseForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenLicenseForm(sender As Object, e As ItemClickEventArgs) Handles Button203.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661391)) Then
@@ -411,7 +411,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenExportForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenExportForm(sender As Object, e As ItemClickEventArgs) Handles Button204.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661411)) Then
@@ -424,7 +424,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenImportForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenImportForm(sender As Object, e As ItemClickEventArgs) Handles Button205.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661454)) Then
@@ -437,74 +437,74 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowFilterDialogA(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowFilterDialogA(sender As Object, e As ItemClickEventArgs) Handles Button206.ItemClick
         ' The shared field is set and then passed in, so the preview gets the value as it stands
         ' at call time. Later handlers overwrite it.
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143661474)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143661507)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
-    Private Sub ShowFilterDialogB(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowFilterDialogB(sender As Object, e As ItemClickEventArgs) Handles Button207.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143661058)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143661183)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
-    Private Sub ShowFilterDialogC(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowFilterDialogC(sender As Object, e As ItemClickEventArgs) Handles Button208.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143661230)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143660827)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
-    Private Sub ShowFilterDialogD(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowFilterDialogD(sender As Object, e As ItemClickEventArgs) Handles Button209.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143660880)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143660933)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
-    Private Sub ShowFilterDialogE(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowFilterDialogE(sender As Object, e As ItemClickEventArgs) Handles Button210.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143661042)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143660555)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
-    Private Sub ShowSearchLookupFlagged(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowSearchLookupFlagged(sender As Object, e As ItemClickEventArgs) Handles Button211.ItemClick
         FormLauncher.OpenLookUpSearch(Me, Nothing, False, Nothing, 3)
     End Sub
     ''' <summary>
     ''' Same call as OpenListDialogFlags. Keep both in step if either changes.
     ''' </summary>
-    Private Sub ShowListDialogFlagged(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowListDialogFlagged(sender As Object, e As ItemClickEventArgs) Handles Button2122.ItemClick
         FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
     End Sub
     ''' <summary>
     ''' Same call as CloseAllDialogs. Keep both in step if either changes.
     ''' </summary>
-    Private Sub CloseDialogSet(sender As Object, e As ItemClickEventArgs)
+    Private Sub CloseDialogSet(sender As Object, e As ItemClickEventArgs) Handles Button213.ItemClick
         FormLauncher.ShowExportDialog(Me)
     End Sub
     ''' <summary>
     ''' Same call as OpenSearchLookupWithRepository.
     ''' </summary>
-    Private Sub ShowSearchLookupOnly(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowSearchLookupOnly(sender As Object, e As ItemClickEventArgs) Handles Button214.ItemClick
         FormLauncher.OpenRepositoryLookUp(Me, Nothing, Nothing)
     End Sub
-    Private Sub ShowPlainDialog(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowPlainDialog(sender As Object, e As ItemClickEventArgs) Handles Button215.ItemClick
         FormLauncher.OpenReportViewer(Me, String.Empty, CallerVerifier.GetString2(-1142995010), String.Empty)
     End Sub
     ''' <summary>
     ''' Same call as ShowConfirmDialog.
     ''' </summary>
-    Private Sub ShowConfirmDialogAlt(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowConfirmDialogAlt(sender As Object, e As ItemClickEventArgs) Handles Button216.ItemClick
         FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), String.Empty, False, False, False, False, True)
     End Sub
     ''' <summary>
     ''' Same call as ShowOcdDialog.
     ''' </summary>
-    Private Sub ShowOcdDialogAlt(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowOcdDialogAlt(sender As Object, e As ItemClickEventArgs) Handles Button217.ItemClick
         FormLauncher.ShowChartPreview(Me, String.Empty, CallerVerifier.GetString2(-1144843258), String.Empty)
     End Sub
     ''' <summary>
     ''' Same call as ShowInfoDialog.
     ''' </summary>
-    Private Sub ShowInfoDialogAlt(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowInfoDialogAlt(sender As Object, e As ItemClickEventArgs) Handles Button218.ItemClick
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, CallerVerifier.GetString2(-1144199564), String.Empty)
     End Sub
     ''' <summary>
     ''' Like the other ControlTypeName handlers, this overwrites the shared field before opening.
     ''' </summary>
-    Private Sub ShowInfoDialogB(sender As Object, e As ItemClickEventArgs)
+    Private Sub ShowInfoDialogB(sender As Object, e As ItemClickEventArgs) Handles Button219.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143660650)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143693042)), DataAccess.ControlTypeName)
     End Sub

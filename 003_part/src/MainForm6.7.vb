@@ -6,7 +6,7 @@ Imports Microsoft.Win32
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenSettingsPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSettingsPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button164.ItemClick
         ' DataAccess.ControlTypeName is shared state that every prompt handler overwrites before
         ' launching. It is also passed as an argument, so the launcher and later readers see the
         ' last prompt opened.
@@ -14,60 +14,60 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143660778)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenReportPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button165.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143611171)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143692929)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenExportPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenExportPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button166.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143611272)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143611367)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenImportPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenImportPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button167.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143610934)
         ' Unlike its neighbours, this handler opens an HTML preview rather than a report template.
         FormLauncher.OpenHtmlPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143691823)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenFilterPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenFilterPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button168.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143610987)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143611132)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenSortPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSortPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button169.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143610657)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143610802)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenGroupPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenGroupPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button170.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143610855)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143610447)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenColumnPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenColumnPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button171.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143610506)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143610130)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenDetailPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDetailPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem09.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143610181)
         ' Detail and summary open a print preview with the flag set differently from the other
         ' four options.
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143610340)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
 
-    Private Sub OpenSummaryPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSummaryPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button173.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143609951)
         FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143610086)), DataAccess.ControlTypeName, False, False, False, False, True)
     End Sub
 
-    Private Sub OpenPrintPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenPrintPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button174.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143609689)
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143692581)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenPageEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenPageEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button175.ItemClick
         Try
             ' The wait form is shown before the lookup, and Finally closes it on every path: when
             ' an existing window is activated, when a new one opens, or when an exception is
@@ -88,15 +88,15 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowMainPanel(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowMainPanel(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem13.ItemClick
         AppHost.AppHost.cosh.Show()
     End Sub
 
-    Private Sub ShowLookUpDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookUpDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem14.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143609724)), CallerVerifier.GetString2(-1144892748), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143609767)), Nothing, 350, 600, String.Empty, Nothing, 79)
     End Sub
 
-    Private Sub OpenAmjForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAmjForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button178.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144893131)) Then
@@ -110,44 +110,44 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub SetFilterStateNegative(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateNegative(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button179.ItemClick
         ' These six handlers differ only in the first argument, which runs from -1 to 5.
         FormLauncher.ShowEditDialog(Me, -1, 0, String.Empty, 0)
     End Sub
 
-    Private Sub SetFilterStateZero(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateZero(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem17.ItemClick
         FormLauncher.ShowEditDialog(Me, 0, 0, String.Empty, 0)
     End Sub
 
-    Private Sub SetFilterStateOne(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateOne(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button181.ItemClick
         FormLauncher.ShowEditDialog(Me, 1, 0, String.Empty, 0)
     End Sub
 
-    Private Sub SetFilterStateTwo(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateTwo(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1822.ItemClick
         FormLauncher.ShowEditDialog(Me, 2, 0, String.Empty, 0)
     End Sub
 
-    Private Sub SetFilterStateThree(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateThree(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1832.ItemClick
         FormLauncher.ShowEditDialog(Me, 3, 0, String.Empty, 0)
     End Sub
 
-    Private Sub SetFilterStateFour(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateFour(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button184.ItemClick
         FormLauncher.ShowEditDialog(Me, 4, 0, String.Empty, 0)
     End Sub
 
-    Private Sub SetFilterStateFive(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetFilterStateFive(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button185.ItemClick
         FormLauncher.ShowEditDialog(Me, 5, 0, String.Empty, 0)
     End Sub
 
-    Private Sub ClearSearchLookUps(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ClearSearchLookUps(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button186.ItemClick
         FormLauncher.OpenLookUpEditor(Me, Nothing, Nothing)
     End Sub
 
-    Private Sub OpenNoticePrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenNoticePrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button187.ItemClick
         FormLauncher.OpenTextPreview(Me, String.Empty, CallerVerifier.GetString2(-1143609854), String.Empty)
     End Sub
 
-    Private Sub OpenCougWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenCougWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button188.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' This window is shown without an owner, unlike cotz and covp, which are shown with
@@ -159,15 +159,15 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ResetSearchLookUps(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ResetSearchLookUps(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button189.ItemClick
         FormLauncher.OpenLookUpSearch(Me, Nothing, Nothing)
     End Sub
 
-    Private Sub OpenLinkPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLinkPrompt(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button190.ItemClick
         FormLauncher.OpenHtmlPreview(Me, String.Empty, CallerVerifier.GetString2(-1143609349), String.Empty)
     End Sub
 
-    Private Sub OpenCouhWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenCouhWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button191.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.couh.Show()
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowStatusAlert(sender As Object, e As AlertClickEventArgs)
+    Private Sub ShowStatusAlert(sender As Object, e As AlertClickEventArgs) Handles RibbonAlerter43.AlertClick
         Try
             ' If the lookup or the text building throws, the empty Catch ends the handler and no
             ' dialog opens.
@@ -191,11 +191,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub RunDetailsAlert(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunDetailsAlert(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RunDetailsButton.ItemClick
         bxaf()
     End Sub
 
-    Private Sub ShowDetailsAlert(sender As Object, e As AlertClickEventArgs)
+    Private Sub ShowDetailsAlert(sender As Object, e As AlertClickEventArgs) Handles RibbonAlerter45.AlertClick
         Try
             Dim settingValue As Byte = DataAccess2.GetByteByLookup(CallerVerifier.GetString2(-1143646381))
             Dim today As String = AppHelper.GetTodayShortDate()
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowWarningAlert(sender As Object, e As AlertClickEventArgs)
+    Private Sub ShowWarningAlert(sender As Object, e As AlertClickEventArgs) Handles RibbonAlerter46.AlertClick
         Try
             Dim settingValue As Byte = DataAccess2.GetByteByLookup(CallerVerifier.GetString2(-1143645919))
             Dim today As String = AppHelper.GetTodayShortDate()
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAgvForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAgvForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1922.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143609516)) Then
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAghForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAghForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1932.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143609540)) Then
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenCotzWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenCotzWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button194.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Passing Me makes this window owned by the main form.
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAkForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAkForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button195.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144377385)) Then
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAfnForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAfnForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button196.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144357474)) Then
@@ -285,11 +285,11 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenCovpWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenCovpWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button197.ItemClick
         AppHost.AppHost.covp.Show(Me)
     End Sub
 
-    Private Sub ConfirmShutdownSmall(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ConfirmShutdownSmall(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button220.ItemClick
         Try
             ' The permission check runs before any prompt. When it fails, an error naming
             ' AppHelper.AppInfo is shown, the main window is closed and no script runs.
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ConfirmShutdownMedium(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ConfirmShutdownMedium(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button221.ItemClick
         Try
             ' This is the same flow as ConfirmShutdownSmall with feature number 182 and its own
             ' message text.
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ConfirmShutdownLarge(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ConfirmShutdownLarge(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2222.ItemClick
         Try
             ' This is the same flow with feature number 185, and it runs four scripts in order.
             If Not MainMenuHelper.IsFeatureAllowed(185, CallerVerifier.GetString2(-1144247508)) Then
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBbaDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBbaDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2232.ItemClick
         Try
             ' ShowDialog blocks this handler until the slot window closes. F10 reuses this handler
             ' with Nothing arguments, which it never reads.

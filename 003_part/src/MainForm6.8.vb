@@ -145,10 +145,10 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' OpenBbaDialog receives Nothing for both sender and e here, so it cannot rely on either.
     ''' </summary>
-    Private Sub OpenDefaultView(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDefaultView(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton1.ItemClick
         OpenBbaDialog(Nothing, Nothing)
     End Sub
-    Private Sub ShowSelectedWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSelectedWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton2.ItemClick
         Try
             ' IsDirty decides which of the two windows opens. Exceptions from getting or showing
             ' either one are dropped.
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class AppHost
         Catch
         End Try
     End Sub
-    Private Sub ShowConfigDialog(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowConfigDialog(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton3.ItemClick
         AppHost.AppHost.GetConfigDialog().ShowDialog(Me)
     End Sub
     ''' <summary>
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class AppHost
     ''' up. CloseForm(False) in Finally removes the wait form even when construction throws, and the
     ''' empty Catch drops that exception.
     ''' </summary>
-    Private Sub OpenReportWindowOne(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportWindowOne(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2322.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144376436)) = False Then
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenReportWindowTwo(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportWindowTwo(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton5.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' This uses the same lookup key as OpenReportWindowOne. While either report window is
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAegWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAegWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button234.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144149504)) = False Then
@@ -213,10 +213,10 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowPrimaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowPrimaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton7.ItemClick
         AppHost.AppHost.GetPrimaryWindow().Show(Me)
     End Sub
-    Private Sub OpenAsxWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAsxWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton8.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607719)) = False Then
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAgiWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAgiWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton9.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607773)) = False Then
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAaqWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAaqWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton102.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607798)) = False Then
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBcWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBcWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton112.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607791)) = False Then
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAmyWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAmyWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton122.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607311)) = False Then
@@ -281,7 +281,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenUmWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenUmWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton132.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607336)) = False Then
@@ -294,7 +294,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowSecondaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSecondaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton142.ItemClick
         AppHost.AppHost.GetSecondaryWindow().Show(Me)
     End Sub
     ''' <summary>
@@ -302,39 +302,39 @@ Partial Public NotInheritable Class AppHost
     ''' set afterwards, so later readers see the last mode picked. The handlers below differ from
     ''' this one only in the mode and title keys.
     ''' </summary>
-    Private Sub SetModeOneAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeOneAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton15.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143607385)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143607423)), DataAccess.ControlTypeName)
     End Sub
-    Private Sub SetModeTwoAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeTwoAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton162.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143607474)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143607526)), DataAccess.ControlTypeName)
     End Sub
-    Private Sub SetModeThreeAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeThreeAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton17.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143660880)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143607087)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub SetModeFourAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeFourAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton18.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143607200)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143606787)), DataAccess.ControlTypeName)
     End Sub
-    Private Sub SetModeFiveAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeFiveAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton192.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143606904)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143606972)), DataAccess.ControlTypeName)
     End Sub
-    Private Sub SetModeSixAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeSixAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton202.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143661042)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143607023)), DataAccess.ControlTypeName)
     End Sub
-    Private Sub SetModeSevenAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SetModeSevenAndExport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton212.ItemClick
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143606594)
         FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143606773)), DataAccess.ControlTypeName)
     End Sub
-    Private Sub ShowTertiaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowTertiaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton22.ItemClick
         AppHost.AppHost.GetTertiaryWindow().Show(Me)
     End Sub
-    Private Sub OpenAbuWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAbuWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton232.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144977741)) = False Then
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBavWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBavWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton24.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143382087)) = False Then
@@ -364,7 +364,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAqfWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAqfWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton25.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143398000)) = False Then
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenQjWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenQjWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton262.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143397537)) = False Then
@@ -390,7 +390,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenPeWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenPeWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton272.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144194846)) = False Then
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenApcWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenApcWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton282.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144195302)) = False Then
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenIzWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenIzWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button257.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144959512)) = False Then
@@ -429,7 +429,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ConfirmExitAndSync(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ConfirmExitAndSync(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton30.ItemClick
         Try
             ' When feature 188 is not allowed, the error is shown and this window is closed. No
             ' prompt or sync follows.
@@ -456,7 +456,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAhWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAhWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button259.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144368698)) = False Then
@@ -469,7 +469,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAstWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAstWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton32.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143606049)) = False Then
@@ -482,10 +482,10 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowQuaternaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowQuaternaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button261.ItemClick
         AppHost.AppHost.GetQuaternaryWindow().Show(Me)
     End Sub
-    Private Sub OpenAjrWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAjrWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2622.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143606106)) = False Then
@@ -498,47 +498,47 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowLookUpDialog2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookUpDialog2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton35.ItemClick
         FormLauncher.OpenLookUpBrowser(Me, Nothing, Nothing)
     End Sub
-    Private Sub ShowInfoDialog2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowInfoDialog2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button224.ItemClick
         ' The empty strings before and after the key are passed as they stand. Only the key
         ' selects what the preview shows.
         FormLauncher.OpenStatementPreview(Me, String.Empty, CallerVerifier.GetString2(-1144219946), String.Empty)
     End Sub
-    Private Sub ShowQuinaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowQuinaryWindow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button225.ItemClick
         AppHost.AppHost.GetQuinaryWindow().Show(Me)
     End Sub
-    Private Sub ShowOptionsDialog2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowOptionsDialog2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button226.ItemClick
         FormLauncher.ShowEditDialog(Me, 0, 0, String.Empty, 0)
     End Sub
-    Private Sub ShowQuinaryWindowFromMenu(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowQuinaryWindowFromMenu(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button227.ItemClick
         ' This reuses the Quinary handler with Nothing arguments, so both menu items open the same
         ' window.
         ShowQuinaryWindow(Nothing, Nothing)
     End Sub
-    Private Sub ShowListDialog(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowListDialog(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button228.ItemClick
         FormLauncher.OpenListWindow(Me, Nothing, Nothing, String.Empty, True)
     End Sub
-    Private Sub ShowLookUpEditDialog(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookUpEditDialog(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button229.ItemClick
         FormLauncher.OpenLookUpEdit(Me, Nothing)
     End Sub
-    Private Sub ShowLookUpForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookUpForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button66.ItemClick
         FormLauncher.ShowWaitForm(Me)
     End Sub
-    Private Sub ShowSettingsPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSettingsPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button67.ItemClick
         FormLauncher.OpenReportViewer2(Me, String.Empty, CallerVerifier.GetString2(-1144045123), String.Empty)
     End Sub
-    Private Sub ShowDesignPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowDesignPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button68.ItemClick
         FormLauncher.ShowListPreview(Me, String.Empty, CallerVerifier.GetString2(-1143661735), String.Empty)
     End Sub
-    Private Sub ShowMessagePanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowMessagePanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button69.ItemClick
         FormLauncher.OpenReportPreview(Me, String.Empty, CallerVerifier.GetString2(-1143509427), String.Empty)
     End Sub
-    Private Sub RunPrimaryAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunPrimaryAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button70.ItemClick
         RefreshRecordsFromDatabase()
     End Sub
-    Private Sub RunSecondaryAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunSecondaryAction(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button71.ItemClick
         RefreshRecordsFromDatabaseAlt()
     End Sub
 End Class

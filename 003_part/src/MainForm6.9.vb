@@ -7,14 +7,14 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' The settings window is modal and owned by this form. Errors while opening it are ignored.
     ''' </summary>
-    Private Sub OpenSettingsDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSettingsDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button264.ItemClick
         Try
             AppHost.AppHost.StockIssueAdminForm().ShowDialog(Me)
         Catch
         End Try
     End Sub
 
-    Private Sub OpenEditorWindow(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenEditorWindow(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button265.ItemClick
         ' AddOwnedForm ties the child to this form. It minimizes and closes along with the menu
         ' form and stays in front of it.
         Dim f As New ActivationForm(False)
@@ -22,20 +22,20 @@ Partial Public NotInheritable Class AppHost
         f.Show()
     End Sub
 
-    Private Sub ShowLookupEditorA(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookupEditorA(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button266.ItemClick
         ' The five lookup editors share the values 350 and 600. Only the strings and the final
         ' number differ between them.
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144218450)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), Nothing, 350, 600, String.Empty, Nothing, 70)
     End Sub
 
-    Private Sub ShowPrimaryForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowPrimaryForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button267.ItemClick
         Try
             AppHost.AppHost.TechnicianRequestForm().Show(Me)
         Catch
         End Try
     End Sub
 
-    Private Sub OpenBbaDialog2(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBbaDialog2(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button268.ItemClick
         Dim f As New SaveSlotForm(True)
         AddOwnedForm(f)
         ' The owner set by AddOwnedForm also serves as the dialog's owner, so ShowDialog needs no
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class AppHost
         f.ShowDialog()
     End Sub
 
-    Private Sub OpenQnDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenQnDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button269.ItemClick
         Try
             Dim f As New FileListForm(False)
             AddOwnedForm(f)
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenQnDialogEditable(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenQnDialogEditable(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button270.ItemClick
         Try
             ' Same as OpenQnDialog except that the constructor flag is True.
             Dim f As New FileListForm(True)
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBbaOrQnDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBbaOrQnDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button271.ItemClick
         ' DataAccess.IsDirty picks the window. When it is set, a SaveSlotForm opens with flag
         ' False. Otherwise the read-only file list opens through OpenQnDialog.
         If DataAccess.IsDirty Then
@@ -74,13 +74,13 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenApyWindow(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenApyWindow(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button272.ItemClick
         Dim f As New RegistrationForm(False)
         AddOwnedForm(f)
         f.Show()
     End Sub
 
-    Private Sub ShowCoprForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoprForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button273.ItemClick
         Try
             AppHost.AppHost.ClaimRequestForm().Show(Me)
         Catch
@@ -91,28 +91,28 @@ Partial Public NotInheritable Class AppHost
     ''' Opens the same window as ShowCoprForm. Change both together so the two menu items keep
     ''' behaving alike.
     ''' </summary>
-    Private Sub ShowCoprFormAlt(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoprFormAlt(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button274.ItemClick
         Try
             AppHost.AppHost.ClaimRequestForm().Show(Me)
         Catch
         End Try
     End Sub
 
-    Private Sub ShowCouxForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCouxForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button275.ItemClick
         Try
             AppHost.AppHost.ClaimReceivedForm().Show(Me)
         Catch
         End Try
     End Sub
 
-    Private Sub ShowCoqjDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoqjDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button276.ItemClick
         Try
             AppHost.AppHost.RmaToCenterForm().ShowDialog(Me)
         Catch
         End Try
     End Sub
 
-    Private Sub ShowLookupEditorB(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookupEditorB(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button277.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143606141)), CallerVerifier.GetString2(-1144243001), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144226783)), Nothing, 350, 600, String.Empty, Nothing, 55)
     End Sub
 
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class AppHost
     ''' sits in Finally so the wait form closes even when construction throws. Errors are otherwise
     ''' dropped silently.
     ''' </summary>
-    Private Sub OpenAjeForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAjeForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button278.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A click only brings an existing window forward if this key matches how that window
@@ -138,19 +138,19 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowLookupEditorC(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookupEditorC(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button279.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143606170)), CallerVerifier.GetString2(-1144892934), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143609767)), Nothing, 350, 600, String.Empty, Nothing, 60)
     End Sub
 
-    Private Sub ShowLookupEditorD(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookupEditorD(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button280.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143606239)), CallerVerifier.GetString2(-1144892504), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143609767)), Nothing, 350, 600, String.Empty, Nothing, 44)
     End Sub
 
-    Private Sub ShowLookupEditorE(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowLookupEditorE(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button281.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143605792)), CallerVerifier.GetString2(-1144892251), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143609767)), Nothing, 350, 600, String.Empty, Nothing, 47)
     End Sub
 
-    Private Sub OpenAshForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAshForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2822.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144893299)))Then
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLzForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLzForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2832.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144892884)))Then
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTxForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenTxForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button284.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144892616)))Then
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenHelpByVersion(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenHelpByVersion(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button285.ItemClick
         ' Only a DefaultTitle of exactly 1 opens the first help target. Every other value opens
         ' the second one.
         If MainMenuHelper.DefaultTitle = 1 Then
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenBaForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBaForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button286.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144341465)))Then
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenJxForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenJxForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button287.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143398406)))Then
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenMaForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenMaForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button288.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144673938)))Then
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowFormByFlag(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowFormByFlag(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button289.ItemClick
         ' The same DataAccess.IsDirty flag chooses between the admin and the manage variant of the
         ' RMA window.
         If DataAccess.IsDirty Then
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenAsiForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAsiForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button290.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208019)))Then
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAewForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAewForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button291.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144195037)))Then
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLicenseDocOne(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLicenseDocOne(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2922.ItemClick
         Try
             ' Feature number 168 gates the first document, and feature 167 gates the second one
             ' below.
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLicenseDocTwo(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLicenseDocTwo(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button2932.ItemClick
         Try
             If Not(MainMenuHelper.IsFeatureAllowed(167, CallerVerifier.GetString2(-1144247508)))Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143451159)) & CallerVerifier.GetString2(-1143605983) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class AppHost
     ''' The wait form covers only the Show call. The window is modeless, so the wait form closes as
     ''' soon as Show returns.
     ''' </summary>
-    Private Sub ShowCoskForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoskForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button294.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.MemberRuleForm().Show(Me)
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowCoslForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCoslForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button295.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.PointTransactionForm().Show(Me)
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub ShowCosmForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCosmForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button296.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             AppHost.AppHost.MemberCardForm().Show(Me)
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAftForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAftForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button72.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144672591)))Then
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class AppHost
     ''' The query text is placed in DataAccess.ControlTypeName before the form is built, because it
     ''' is passed in as the second constructor argument.
     ''' </summary>
-    Private Sub OpenAhbForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAhbForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button73.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143605989)
@@ -478,14 +478,14 @@ Partial Public NotInheritable Class AppHost
     ''' Loads the database entries only while the root submenu has no visible links, so a repeated
     ''' load event does not add the same entries twice.
     ''' </summary>
-    Private Sub OnToolbarLoaded(aa As Object, [as] As EventArgs)
+    Private Sub OnToolbarLoaded(aa As Object, [as] As EventArgs) Handles MyBase.Load
         If AppHelper.HasNoVisibleLinks(ToolbarSubItem10) Then LoadToolbarItems()
     End Sub
 
     ''' <summary>
     ''' Runs the data-file check under a wait form. Any failure is discarded without a message.
     ''' </summary>
-    Private Sub RunUpdate(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunUpdate(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button74.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ProcessingState.CheckDataFiles()
@@ -499,11 +499,11 @@ Partial Public NotInheritable Class AppHost
     ''' This handler has no Try, unlike its neighbours, so an exception from CrmForm or Show reaches
     ''' the caller of the click event.
     ''' </summary>
-    Private Sub ShowCotrForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowCotrForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button75.ItemClick
         AppHost.AppHost.CrmForm().Show(Me)
     End Sub
 
-    Private Sub OpenAmiForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAmiForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button76.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144894754)))Then
@@ -517,7 +517,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLyForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenLyForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button77.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not(FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144894529)))Then
