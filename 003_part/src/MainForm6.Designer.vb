@@ -1140,7 +1140,7 @@ Partial NotInheritable Class AppHost
 		Me.Controls.Add(Me.DockControl2)
 		Me.Controls.Add(Me.DockControl1)
 		Me.KeyPreview = True
-		Me.Name = "MainForm6"
+		Me.Name = "AppHost"
 		CType(Me.MainBarManager, System.ComponentModel.ISupportInitialize).EndInit()
 		Me.ResumeLayout(False)
 		Me.PerformLayout()
