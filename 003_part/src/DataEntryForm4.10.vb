@@ -21,16 +21,16 @@ Partial Public NotInheritable Class DataEntryForm4
             ' Modes 1 and 2 bind the same list and differ only in the value preselected:
             ' ColumnCount or LineCount.
             If ModeSelector.EditValue = 1 Then
-                GetCombo57.Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
-                GridHelper.BindLookUpFromFile(GetCombo57, CStr(GetCombo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
-                GetCombo57.EditValue = FormLauncher.ColumnCount
-                GetCombo11.EditValue = DBNull.Value
+                Combo57.Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                GridHelper.BindLookUpFromFile(Combo57, CStr(Combo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+                Combo57.EditValue = FormLauncher.ColumnCount
+                Combo11.EditValue = DBNull.Value
                 detailsEnabled = True
             ElseIf ModeSelector.EditValue = 2 Then
-                GetCombo57.Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
-                GridHelper.BindLookUpFromFile(GetCombo57, CStr(GetCombo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
-                GetCombo57.EditValue = FormLauncher.LineCount
-                GetCombo11.EditValue = DBNull.Value
+                Combo57.Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                GridHelper.BindLookUpFromFile(Combo57, CStr(Combo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+                Combo57.EditValue = FormLauncher.LineCount
+                Combo11.EditValue = DBNull.Value
                 SelectionGroup.Text = CallerVerifier.GetString2(-1143596768)
                 ' Mode 2 builds the linked query from ColumnCount. With zero there is nothing to
                 ' link, so the list is emptied and the user is warned for 10 seconds.
@@ -48,12 +48,12 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' used.
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143595153), String.Empty).ToString.Length > 0 Then
                     Dim savedList As String = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143595153), String.Empty).ToString.Replace(";"c, ","c)
-                    GetCombo57.Tag = CallerVerifier.GetString2(-1143407624) & savedList & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                    Combo57.Tag = CallerVerifier.GetString2(-1143407624) & savedList & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
                 Else
-                    GetCombo57.Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                    Combo57.Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
                 End If
-                GridHelper.BindLookUpFromFile(GetCombo57, CStr(GetCombo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
-                GridHelper.LoadLookUpValue(GetCombo57, CallerVerifier.GetString2(-1143590788))
+                GridHelper.BindLookUpFromFile(Combo57, CStr(Combo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+                GridHelper.LoadLookUpValue(Combo57, CallerVerifier.GetString2(-1143590788))
                 SelectionGroup.Text = CallerVerifier.GetString2(-1143592348)
                 ' Mode 3 builds the same linked query from LineCount instead. Zero empties the
                 ' list in the same way.
@@ -65,37 +65,37 @@ Partial Public NotInheritable Class DataEntryForm4
                     GridHelper.BindSearchLookUpFromDatabase(LinkedSearch, LinkedSearch.Properties.View, CStr(LinkedSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1143595028), True, True)
                     LinkedSearch.Properties.View.OptionsView.ShowAutoFilterRow = True
                 End If
-                GridHelper.LoadLookUpValue(GetCombo11, CallerVerifier.GetString2(-1143590871))
+                GridHelper.LoadLookUpValue(Combo11, CallerVerifier.GetString2(-1143590871))
                 ' Each load handler is called right after its lookup's value is restored, so the
                 ' fields that depend on it are refilled.
                 LoadDescription(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(GetLookUp34, CallerVerifier.GetString2(-1143590492))
+                GridHelper.LoadSearchLookUpValue(LookUp34, CallerVerifier.GetString2(-1143590492))
                 LoadItemRecord(Nothing, Nothing)
                 GridHelper.LoadSearchLookUpValue(SecondItemSearch, CallerVerifier.GetString2(-1143590513))
                 LoadSecondItemRecord(Nothing, Nothing)
-                GridHelper.LoadLookUpValue(GetCombo31, CallerVerifier.GetString2(-1143590900))
+                GridHelper.LoadLookUpValue(Combo31, CallerVerifier.GetString2(-1143590900))
                 GridHelper.LoadLookUpValue(PairedCombo, CallerVerifier.GetString2(-1143590891))
-                GridHelper.LoadSearchLookUpValue(GetLookUp54, CallerVerifier.GetString2(-1143590402))
+                GridHelper.LoadSearchLookUpValue(LookUp54, CallerVerifier.GetString2(-1143590402))
                 LoadRecordDetails(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(GetLookUp48, CallerVerifier.GetString2(-1143590461))
+                GridHelper.LoadSearchLookUpValue(LookUp48, CallerVerifier.GetString2(-1143590461))
                 LoadSecondRecord(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(GetLookUp8, CallerVerifier.GetString2(-1143590441))
+                GridHelper.LoadSearchLookUpValue(LookUp8, CallerVerifier.GetString2(-1143590441))
                 LoadHeader(Nothing, Nothing)
             End If
             ' This reset runs in every mode. It empties the lookups, sets quantity spins to 1 and
             ' amounts to 0.0.
             SourceLookUp.EditValue = DBNull.Value
             LinkedSearch.EditValue = DBNull.Value
-            GetLookUp34.EditValue = DBNull.Value
-            GetCombo31.EditValue = DBNull.Value
-            GetMemo51.Text = String.Empty
-            GetLookUp54.EditValue = DBNull.Value
-            GetSpin59.EditValue = 1
-            GetTextBox30.EditValue = 0.0
-            GetTextBox52.EditValue = 0.0
-            GetLookUp48.EditValue = DBNull.Value
+            LookUp34.EditValue = DBNull.Value
+            Combo31.EditValue = DBNull.Value
+            Memo51.Text = String.Empty
+            LookUp54.EditValue = DBNull.Value
+            PrimarySpinEdit.EditValue = 1
+            TextBox30.EditValue = 0.0
+            TextBox52.EditValue = 0.0
+            LookUp48.EditValue = DBNull.Value
             SecondarySpinEdit.EditValue = 1
-            GetTextBox24.EditValue = 0.0
+            TextBox24.EditValue = 0.0
             SecondAmountText.EditValue = 0.0
             ItemSearch.EditValue = DBNull.Value
             ThirdSpinEdit.EditValue = 1
@@ -104,9 +104,9 @@ Partial Public NotInheritable Class DataEntryForm4
             StatusLookUp.EditValue = DBNull.Value
             SecondItemSearch.EditValue = DBNull.Value
             PairedCombo.EditValue = DBNull.Value
-            GetMemo7.Text = String.Empty
-            GetLookUp8.EditValue = DBNull.Value
-            GetSpin13.EditValue = 1
+            Memo7.Text = String.Empty
+            LookUp8.EditValue = DBNull.Value
+            Spin13.EditValue = 1
             FourthAmountText.EditValue = 0.0
             FourthRateText.EditValue = 0.0
             DefaultTypeLookUp.EditValue = DBNull.Value
@@ -135,8 +135,8 @@ Partial Public NotInheritable Class DataEntryForm4
             GridHelper.LoadCheckEditValue(RememberCheck, CallerVerifier.GetString2(-1143590777))
             GridHelper.LoadCheckEditValue(KeepCheck, CallerVerifier.GetString2(-1143590807))
             ' Saved memo text is applied only when the memo is still empty and the setting is not.
-            If GetMemo51.Text.Length = 0 And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590510), String.Empty).ToString.Length > 0 Then GetMemo51.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590510), String.Empty))
-            If GetMemo7.Text.Length = 0 And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590553), String.Empty).ToString.Length > 0 Then GetMemo7.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590553), String.Empty))
+            If Memo51.Text.Length = 0 And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590510), String.Empty).ToString.Length > 0 Then Memo51.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590510), String.Empty))
+            If Memo7.Text.Length = 0 And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590553), String.Empty).ToString.Length > 0 Then Memo7.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590553), String.Empty))
             ' The saved default type must be an integer string, because Integer.Parse throws
             ' otherwise and the Catch shows the alert.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143592894), String.Empty) <> String.Empty Then DefaultTypeLookUp.EditValue = Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143592894))))
@@ -169,10 +169,10 @@ Partial Public NotInheritable Class DataEntryForm4
             LinkedSearch.EditValue = DBNull.Value
         End If
         If ModeSelector.EditValue < 3 Then
-            GetCombo31.Enabled = False
+            Combo31.Enabled = False
             PairedCombo.Enabled = False
         Else
-            GetCombo31.Enabled = True
+            Combo31.Enabled = True
             PairedCombo.Enabled = True
         End If
         ' ApplyModeSelection sets detailsEnabled only in mode 1. Other modes keep whatever value
@@ -262,7 +262,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' The checks run in order, and the first missing selection stops the calculation with
             ' its own message.
-            If Not GridHelper.ValidateSearchLookUpEdit(GetLookUp54, String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1143545606), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Exit Sub
             End If
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class DataEntryForm4
             End If
             ' Percentage of the base amount: a base of 250 at a rate of 8 gives 20. If no status
             ' row was found, kind and rate stay 0, so the result is 0.
-            amount = CDec(GetTextBox52.EditValue * rate / 100)
+            amount = CDec(TextBox52.EditValue * rate / 100)
             ' Kinds 1 and 5 flip the sign, so the same example becomes -20. The flip never reaches
             ' a fixed amount.
             If kind = 1 Or kind = 5 Then amount = amount * -1

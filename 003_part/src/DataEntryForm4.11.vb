@@ -28,11 +28,11 @@ Partial Public NotInheritable Class DataEntryForm4
     ''' Same call as RecalculateTotalsOnChange, so both events give the same totals.
     ''' </summary>
     Private Sub RecalculateTotals(sender As Object, e As EventArgs)
-        CalculateFromEdits(QuantityText, NameText, CodeText)
+        MultiplyValues(QuantityText, NameText, CodeText)
     End Sub
 
     Private Sub RecalculateTotalsOnChange(sender As Object, e As EventArgs)
-        CalculateFromEdits(QuantityText, NameText, CodeText)
+        MultiplyValues(QuantityText, NameText, CodeText)
     End Sub
 
     ''' <summary>
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm1(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetMemo7, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), Memo7, 1, String.Empty, Nothing, Nothing)
             ' Owning the editor keeps it above this form and closes it when this form closes.
             Me.AddOwnedForm(entryForm)
             ' Shown non-modally so this form stays usable while the editor is open.
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm2(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetMemo51, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), Memo51, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm4(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetTextBox5, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextBox5, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm5(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetTextBox46, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextBox46, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
     Private Sub OpenChildForm8(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), GetTextBox41, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), TextBox41, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
     Private Sub OpenChildForm10(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), GetTextBox3, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), TextBox3, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm11(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetTextBox44, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextBox44, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch

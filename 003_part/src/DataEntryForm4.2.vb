@@ -26,6 +26,16 @@ Partial Public NotInheritable Class DataEntryForm4
     Private cusNameInput As String
     Private flagLoadForm As Boolean = True
 
+    ' Read and written by the save code; no piece declared them.
+    Private _firstRecordId As Integer
+    Private _secondAccountId As Integer
+    Private _firstAccountId As Integer
+    Private _projectEntryId As Integer
+    Private _insertColumns As String
+    Private _insertValues As String
+    Private _insertedIds As List(Of Integer) = New List(Of Integer)
+    Private _linkToProject As Boolean
+
     Public Sub New(Optional orderType As Integer = 1, Optional cusId As String = "", Optional cusName As String = "")
 
         ' This call is required by the designer.

@@ -19,18 +19,18 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The fields below are saved only in mode 3. An unset EditValue compares as 0, so it
             ' skips them.
             If ModeLookUp.EditValue = 3 Then
-                Call AppHelper.SaveLookUpRegistryValue(GetCombo57, CallerVerifier.GetString2(-1143590788))
+                Call AppHelper.SaveLookUpRegistryValue(Combo57, CallerVerifier.GetString2(-1143590788))
                 Call AppHelper.SaveLookUpRegistryValue(PostalLookUp, CallerVerifier.GetString2(-1143590821))
-                Call AppHelper.SaveLookUpRegistryValue(GetCombo11, CallerVerifier.GetString2(-1143590871))
-                Call AppHelper.SaveLookUpRegistryValue(GetCombo31, CallerVerifier.GetString2(-1143590900))
+                Call AppHelper.SaveLookUpRegistryValue(Combo11, CallerVerifier.GetString2(-1143590871))
+                Call AppHelper.SaveLookUpRegistryValue(Combo31, CallerVerifier.GetString2(-1143590900))
                 Call AppHelper.SaveLookUpRegistryValue(ExtraLookUp3, CallerVerifier.GetString2(-1143590891))
-                Call GridHelper.SaveSearchLookUpValue(GetLookUp54, CallerVerifier.GetString2(-1143590402))
-                Call GridHelper.SaveSearchLookUpValue(GetLookUp48, CallerVerifier.GetString2(-1143590461))
-                Call GridHelper.SaveSearchLookUpValue(GetLookUp8, CallerVerifier.GetString2(-1143590441))
-                Call GridHelper.SaveSearchLookUpValue(GetLookUp34, CallerVerifier.GetString2(-1143590492))
+                Call GridHelper.SaveSearchLookUpValue(LookUp54, CallerVerifier.GetString2(-1143590402))
+                Call GridHelper.SaveSearchLookUpValue(LookUp48, CallerVerifier.GetString2(-1143590461))
+                Call GridHelper.SaveSearchLookUpValue(LookUp8, CallerVerifier.GetString2(-1143590441))
+                Call GridHelper.SaveSearchLookUpValue(LookUp34, CallerVerifier.GetString2(-1143590492))
                 Call GridHelper.SaveSearchLookUpValue(ExtraGridLookUp, CallerVerifier.GetString2(-1143590513))
-                Call AppHelper.SaveMemoRegistryValue(GetMemo51, CallerVerifier.GetString2(-1143590510))
-                Call AppHelper.SaveMemoRegistryValue(GetMemo7, CallerVerifier.GetString2(-1143590553))
+                Call AppHelper.SaveMemoRegistryValue(Memo51, CallerVerifier.GetString2(-1143590510))
+                Call AppHelper.SaveMemoRegistryValue(Memo7, CallerVerifier.GetString2(-1143590553))
             End If
             ' Clears the slot 106 registration made during load.
             Call ServiceRegistry.SetSlot106(Nothing)
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
             ' Using the largest Decimal as the upper bound leaves these spin editors effectively
             ' unlimited upward.
-            With GetSpin59
+            With PrimarySpinEdit
                 .Properties.MaxValue = Decimal.MaxValue
             End With
 
@@ -85,24 +85,24 @@ Partial Public NotInheritable Class DataEntryForm4
                 .Properties.MaxValue = Decimal.MaxValue
             End With
 
-            With GetSpin13
+            With Spin13
                 .Properties.MaxValue = Decimal.MaxValue
             End With
 
-            With GetCombo57
+            With Combo57
                 .Tag = CallerVerifier.GetString2(-1143590249) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
             End With
-            Call GridHelper.BindLookUpFromFile(GetCombo57, GetCombo57.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            Call GridHelper.BindLookUpFromFile(Combo57, Combo57.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            With GetCombo11
+            With Combo11
                 .Tag = CallerVerifier.GetString2(-1144342006) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             End With
-            Call GridHelper.BindLookUpFromFile(GetCombo11, GetCombo11.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            Call GridHelper.BindLookUpFromFile(Combo11, Combo11.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            With GetLookUp34
+            With LookUp34
                 .Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
             End With
-            Call GridHelper.BindSearchLookUpFromDatabase(GetLookUp34, GetLookUp34.Properties.View, GetLookUp34.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            Call GridHelper.BindSearchLookUpFromDatabase(LookUp34, LookUp34.Properties.View, LookUp34.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
 
             With ExtraGridLookUp
                 .Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
@@ -117,32 +117,32 @@ Partial Public NotInheritable Class DataEntryForm4
                 queryText += CallerVerifier.GetString2(-1143590003) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143589960)) & CallerVerifier.GetString2(-1144219520)
             End If
 
-            With GetLookUp54
+            With LookUp54
                 .Tag = CallerVerifier.GetString2(-1143590034) & queryText & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144254220)
             End With
-            Call GridHelper.BindSearchLookUpFromDatabase(GetLookUp54, GetLookUp54.Properties.View, GetLookUp54.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            Call GridHelper.BindSearchLookUpFromDatabase(LookUp54, LookUp54.Properties.View, LookUp54.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
 
-            With GetLookUp48
+            With LookUp48
                 .Tag = CallerVerifier.GetString2(-1143589670) & queryText & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144254220)
             End With
-            Call GridHelper.BindSearchLookUpFromDatabase(GetLookUp48, GetLookUp48.Properties.View, GetLookUp48.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            Call GridHelper.BindSearchLookUpFromDatabase(LookUp48, LookUp48.Properties.View, LookUp48.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
 
             With ItemSearch
                 .Tag = CallerVerifier.GetString2(-1143589670) & queryText & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144254220)
             End With
             Call GridHelper.BindSearchLookUpFromDatabase(ItemSearch, ItemSearch.Properties.View, ItemSearch.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
 
-            ' Rebuilt from the same base but with a different saved setting, so GetLookUp8 is
+            ' Rebuilt from the same base but with a different saved setting, so LookUp8 is
             ' filtered independently of the three lookups above.
             queryText = CallerVerifier.GetString2(-1143589926) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144100262)
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143589835), String.Empty) <> String.Empty Then
                 queryText += CallerVerifier.GetString2(-1143590003) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143589835)) & CallerVerifier.GetString2(-1144219520)
             End If
 
-            With GetLookUp8
+            With LookUp8
                 .Tag = CallerVerifier.GetString2(-1143589670) & queryText & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144254220)
             End With
-            Call GridHelper.BindSearchLookUpFromDatabase(GetLookUp8, GetLookUp8.Properties.View, GetLookUp8.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            Call GridHelper.BindSearchLookUpFromDatabase(LookUp8, LookUp8.Properties.View, LookUp8.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
 
             With SecondaryLookUp
                 .Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class DataEntryForm4
             End If
 
             ' One query text serves all four lookups, so they always list the same rows.
-            With GetCombo31
+            With Combo31
                 .Tag = queryText
             End With
             With ExtraLookUp3
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class DataEntryForm4
             With UnitLookUp
                 .Tag = queryText
             End With
-            Call GridHelper.BindLookUpFromFile(GetCombo31, GetCombo31.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            Call GridHelper.BindLookUpFromFile(Combo31, Combo31.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             Call GridHelper.BindLookUpFromFile(ExtraLookUp3, ExtraLookUp3.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             Call GridHelper.BindLookUpFromFile(CurrencyLookUp, CurrencyLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             Call GridHelper.BindLookUpFromFile(UnitLookUp, UnitLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)

@@ -23,20 +23,20 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The delivery order, invoice, payment date and amount checks run only when no invoice
             ' number is chosen. Once an invoice number is set, all four are skipped.
             If Not GridHelper.ValidateLookUpEdit(InvoiceNumberLookUp(), String.Empty, False, False) Then
-                If Not GridHelper.ValidateSearchLookUpEdit(Combo57, String.Empty, False, False) Then
+                If Not GridHelper.ValidateLookUpEdit(Combo57, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("Isikan No Delivery Order!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
-                If Not GridHelper.ValidateLookUpEdit(LookUp34, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("Invoice tidak boleh kosong!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
-                If Not GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("Tgl Bayar tidak boleh kosong!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
                 ' Both amounts must be non-zero. A zero in either one blocks saving.
-                If GetSpin59().EditValue = 0 Or TextBox30.EditValue = 0.0# Then
+                If PrimarySpinEdit.EditValue = 0 Or TextBox30.EditValue = 0.0# Then
                     XtraMessageBox.Show(TranslationModule.Translate("Tidak ada jumlah Amount yang dilunasi!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The transaction, description, amount and shipping-income checks apply only while the
             ' full-deduction box is ticked.
             If FullDeductionCheck().Checked Then
-                If Not GridHelper.ValidateSearchLookUpEdit(Combo11, String.Empty, False, False) Then
+                If Not GridHelper.ValidateLookUpEdit(Combo11, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("Isikan No Transaksi!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     XtraMessageBox.Show(TranslationModule.Translate("Isikan Keterangan!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
-                If Not GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("Isikan Amount!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class DataEntryForm4
             If DispositionTypeGroup().EditValue = 3 Then
                 ' The reference number is compared only when the combo holds a value that passes
                 ' validation. An empty combo passes this block.
-                If GridHelper.ValidateSearchLookUpEdit(Combo57, String.Empty, False, False) Then
+                If GridHelper.ValidateLookUpEdit(Combo57, String.Empty, False, False) Then
                     If Combo57.EditValue = FormLauncher.LineCount Or Combo57.EditValue = FormLauncher.ColumnCount Then
                         XtraMessageBox.Show("No Ref tidak sesuai!", "Peringatan", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Return False

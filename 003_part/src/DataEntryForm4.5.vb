@@ -53,7 +53,7 @@ Partial Public Class DataEntryForm4
                 istemp = String.Empty
                 _intListThree.Clear()
                 sorgu = CallerVerifier.GetString2(-1143600641) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355650), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600676) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355741), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600712)
-                If GridHelper.ValidateLookUpEdit(LookUp34, String.Empty, False, False) Then
+                If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) Then
                     _intListThree.Add(LookUp34.EditValue)
                 End If
                 If GridHelper.ValidateLookUpEdit(TargetAccountLookUp, String.Empty, False, False) Then
@@ -66,13 +66,13 @@ Partial Public Class DataEntryForm4
                 msd.PrimaryKey = {msd.Columns(CallerVerifier.GetString2(-1144101327))}
                 _intListTwo.Clear()
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143600793) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600850) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143600886) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1143600874)
-                If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
                     _intListTwo.Add(LookUp54.EditValue)
                 End If
-                If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
                     _intListTwo.Add(LookUp8.EditValue)
                 End If
-                If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
                     _intListTwo.Add(LookUp48.EditValue)
                 End If
                 If GridHelper.ValidateSearchLookUpEdit(ItemSearch, String.Empty, False, False) Then
@@ -120,14 +120,14 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144354850) & Combo57.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             bagkod2 = sqlKomut.ExecuteScalar
-                            If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                            If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
                                 rowper = FindRowByCode(mdp, LookUp54.EditValue)
                                 If rowper Is Nothing Then
                                     sqltransaction.Rollback()
                                     Exit Sub
                                 End If
                             End If
-                            If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                            If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
                                 rowkrd = FindRowByCode(mdp, LookUp48.EditValue)
                                 If rowkrd Is Nothing Then
                                     sqltransaction.Rollback()
@@ -213,14 +213,14 @@ Partial Public Class DataEntryForm4
                             If _firstRecordId > 0 Then
                                 _insertedIds.Add(_firstRecordId)
 
-                                If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, TextBox46.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin59().EditValue)), TextBox30.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label22.Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, TextBox46.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(PrimarySpinEdit.EditValue)), TextBox30.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label22.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
                                         sqlKomut.ExecuteNonQuery()
                                     End If
                                 End If
-                                If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                                If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
                                     hareketSorgu = FormatReceiptLine(_firstRecordId, rowkrd, TextBox41.Text, TextBox44.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(SecondarySpinEdit.EditValue)), TextBox24.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label20.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
@@ -343,7 +343,7 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144354850) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut.CommandText = sorgu
                             bagkod2 = sqlKomut.ExecuteScalar
-                            If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                            If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
                                 rowkrd = FindRowByCode(mdp, LookUp8.EditValue)
                                 If rowkrd Is Nothing Then
                                     sqltransaction.Rollback()
@@ -413,7 +413,7 @@ Partial Public Class DataEntryForm4
                             _intValue04 = sqlKomut.ExecuteScalar
                             If _intValue04 > 0 Then
                                 _insertedIds.Add(_intValue04)
-                                If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                                If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
                                     hareketSorgu = FormatReceiptLine(_intValue04, rowkrd, TextBox3.Text, TextBox5.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Spin13.EditValue)), SecondPriceText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Button37.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
@@ -619,14 +619,14 @@ Partial Public Class DataEntryForm4
                             sqlKomut2.CommandText = sorgu
                             bagkod2 = sqlKomut2.ExecuteScalar
 
-                            If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
+                            If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
                                 rowper = FindRowByCode(mdp, LookUp54.EditValue)
                                 If rowper Is Nothing Then
                                     sqltransaction2.Rollback()
                                     Exit Sub
                                 End If
                             End If
-                            If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                            If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
                                 rowkrd = FindRowByCode(mdp, LookUp48.EditValue)
                                 If rowkrd Is Nothing Then
                                     sqltransaction2.Rollback()
@@ -710,14 +710,14 @@ Partial Public Class DataEntryForm4
                             If _firstRecordId > 0 Then
                                 _insertedIds.Add(_firstRecordId)
 
-                                If GridHelper.ValidateLookUpEdit(LookUp54, String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, TextBox46.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetSpin59().EditValue)), TextBox30.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label22.Text)), 0, bolidakilerivar)
+                                If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, rowper, FirstItemName.Text, TextBox46.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(PrimarySpinEdit.EditValue)), TextBox30.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label22.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu
                                         sqlKomut2.ExecuteNonQuery()
                                     End If
                                 End If
-                                If GridHelper.ValidateLookUpEdit(LookUp48, String.Empty, False, False) Then
+                                If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
                                     hareketSorgu = FormatReceiptLine(_firstRecordId, rowkrd, TextBox41.Text, TextBox44.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(SecondarySpinEdit.EditValue)), TextBox24.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(label20.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu
@@ -837,7 +837,7 @@ Partial Public Class DataEntryForm4
                             sorgu = CallerVerifier.GetString2(-1144349628) & Combo11.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlKomut2.CommandText = sorgu
                             bagkod2 = sqlKomut2.ExecuteScalar
-                            If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                            If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
                                 rowper = FindRowByCode(mdp, LookUp8.EditValue)
                                 If rowper Is Nothing Then
                                     sqltransaction2.Rollback()
@@ -907,7 +907,7 @@ Partial Public Class DataEntryForm4
                             _intValue04 = sqlKomut2.ExecuteScalar
                             If _intValue04 > 0 Then
                                 _insertedIds.Add(_intValue04)
-                                If GridHelper.ValidateLookUpEdit(LookUp8, String.Empty, False, False) Then
+                                If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
                                     hareketSorgu = FormatReceiptLine(_intValue04, rowper, TextBox3.Text, TextBox5.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Spin13.EditValue)), SecondPriceText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Button37.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu

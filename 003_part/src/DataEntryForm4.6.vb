@@ -143,7 +143,7 @@ Partial Public NotInheritable Class DataEntryForm4
             ' And, not AndAlso, so both validations always run. If EditValue cannot be converted
             ' by CInt, the catch sets the same fallback text as the invalid case.
             If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
-                label22.Text = GetDisplayValue(bisc, CInt(LookUp54.EditValue)).ToString()
+                label22.Text = GetBrandRate(bisc, CInt(LookUp54.EditValue)).ToString()
             Else
                 label22.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RefreshSecondLabel()
         Try
             If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
-                label20.Text = GetDisplayValue(bisc, CInt(LookUp48.EditValue)).ToString()
+                label20.Text = GetBrandRate(bisc, CInt(LookUp48.EditValue)).ToString()
             Else
                 label20.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -167,19 +167,19 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RefreshThirdLabel()
         Try
             If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(ItemSearch(), String.Empty, False, False) Then
-                GetItemInfoLabel().Text = GetDisplayValue(bisc, CInt(ItemSearch().EditValue)).ToString()
+                ItemInfoLabel.Text = GetBrandRate(bisc, CInt(ItemSearch().EditValue)).ToString()
             Else
-                GetItemInfoLabel().Text = CallerVerifier.GetString2(-1144099316)
+                ItemInfoLabel.Text = CallerVerifier.GetString2(-1144099316)
             End If
         Catch ex As Exception
-            GetItemInfoLabel().Text = CallerVerifier.GetString2(-1144099316)
+            ItemInfoLabel.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
 
     Private Sub RefreshFourthLabel()
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetSecondTypeLookUp(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
-                Button37.Text = GetDisplayValue(bisl, CInt(LookUp8.EditValue)).ToString()
+            If GridHelper.ValidateSearchLookUpEdit(SecondTypeLookUp, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
+                Button37.Text = GetBrandRate(bisl, CInt(LookUp8.EditValue)).ToString()
             Else
                 Button37.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -286,8 +286,8 @@ Partial Public NotInheritable Class DataEntryForm4
                         drSql.Read()
                         ' Text and Tag get the same value, so Tag keeps the loaded value even if
                         ' Text is later edited.
-                        GetGroupText().Text = drSql.Item(CallerVerifier.GetString2(-1144295887))
-                        GetGroupText().Tag = drSql.Item(CallerVerifier.GetString2(-1144295887))
+                        GroupText.Text = drSql.Item(CallerVerifier.GetString2(-1144295887))
+                        GroupText.Tag = drSql.Item(CallerVerifier.GetString2(-1144295887))
                         TextBox30.EditValue = drSql.Item(CallerVerifier.GetString2(-1143027133))
                     End If
                     drSql.Close()
@@ -296,15 +296,15 @@ Partial Public NotInheritable Class DataEntryForm4
                     drOle = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, bisw, True)
                     If drOle.HasRows Then
                         drOle.Read()
-                        GetGroupText().Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
-                        GetGroupText().Tag = drOle.Item(CallerVerifier.GetString2(-1144295887))
+                        GroupText.Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
+                        GroupText.Tag = drOle.Item(CallerVerifier.GetString2(-1144295887))
                         TextBox30.EditValue = drOle.Item(CallerVerifier.GetString2(-1143027133))
                     End If
                     drOle.Close()
                     drOle = Nothing
                 End If
 
-                ' A result above 0 selects that value in GetLookUp8. Zero or less clears it to
+                ' A result above 0 selects that value in LookUp8. Zero or less clears it to
                 ' DBNull.
                 Dim relatedId As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143597774) & CInt(LookUp54.EditValue).ToString() & CallerVerifier.GetString2(-1144100262))
                 If relatedId > 0 Then
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class DataEntryForm4
             Else
                 ' An invalid selection clears the text and sets the number to 0.0. Tag is left as
                 ' it was.
-                GetGroupText().Text = String.Empty
+                GroupText.Text = String.Empty
                 TextBox30.EditValue = 0.0
             End If
         Catch ex As Exception
@@ -329,8 +329,8 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     ''' <summary>
-    ''' Same query and reader handling as LoadRecordDetails, driven by GetLookUp48 and filling
-    ''' GetTextBox41 and GetTextBox24.
+    ''' Same query and reader handling as LoadRecordDetails, driven by LookUp48 and filling
+    ''' TextBox41 and TextBox24.
     ''' </summary>
     Private Sub LoadSecondRecord(ByVal sender As Object, ByVal e As EventArgs)
         Try

@@ -28,9 +28,9 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' The radio value picks the report. 1 and 2 each open their own report, and any
                 ' other value falls through to the third. All three use the same filter built
                 ' around DocumentName and differ only in the report name and the four flags.
-                If GetReportTypeRadio().EditValue = 1 Then
+                If ReportTypeRadio.EditValue = 1 Then
                     FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597375), CallerVerifier.GetString2(-1144295069) & DocumentName & CallerVerifier.GetString2(-1144100262), False, False, False, True)
-                ElseIf GetReportTypeRadio().EditValue = 2 Then
+                ElseIf ReportTypeRadio.EditValue = 2 Then
                     FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597382), CallerVerifier.GetString2(-1144295069) & DocumentName & CallerVerifier.GetString2(-1144100262), True, False, True, False)
                 Else
                     FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1144295002), CallerVerifier.GetString2(-1144295069) & DocumentName & CallerVerifier.GetString2(-1144100262), False, True, False, False)
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub HideSecondLookupColumn2(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            GetSecondLookUp().Properties.View.Columns(0).Visible = False
+            SecondLookUp.Properties.View.Columns(0).Visible = False
         Catch ex As Exception
         End Try
     End Sub
@@ -78,10 +78,10 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenSecondDetail(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetSecondLookUp(), String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, CInt(GetSecondLookUp().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetSecondLookUp(), CallerVerifier.GetString2(-1144101327), Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(SecondLookUp, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, CInt(SecondLookUp.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, SecondLookUp, CallerVerifier.GetString2(-1144101327), Nothing)
             Else
-                Dim editForm As New ConfigurationEditForm(True, 0, False, GetSecondLookUp(), False, True)
+                Dim editForm As New ConfigurationEditForm(True, 0, False, SecondLookUp, False, True)
                 Me.AddOwnedForm(editForm)
                 editForm.Show()
             End If
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     ' newly loaded first brand. The second lookup only copies the first one when a
                     ' row was found, because the no-row paths exit before this point.
                     UpdatePrimaryDirection()
-                    GetSecondLookUp().EditValue = LookUp34.EditValue
+                    SecondLookUp.EditValue = LookUp34.EditValue
 
                 End If
 
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' later edit to Text.
                         TextBox3.Text = dr("Name")
                         TextBox3.Tag = dr("Name")
-                        GetGroupLookUp().EditValue = dr("GroupPartId")
+                        GroupLookUp.EditValue = dr("GroupPartId")
                     End If
 
                     dr.Close()
@@ -430,7 +430,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         dr.Read()
                         TextBox3.Text = dr("Name")
                         TextBox3.Tag = dr("Name")
-                        GetGroupLookUp().EditValue = dr("GroupPartId")
+                        GroupLookUp.EditValue = dr("GroupPartId")
                     End If
 
                     dr.Close()
@@ -442,7 +442,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 TextBox3.Text = String.Empty
                 ' The group is cleared with 0D, not DBNull, so the group lookup gets a numeric
                 ' empty value.
-                GetGroupLookUp().EditValue = 0D
+                GroupLookUp.EditValue = 0D
             End If
 
         Catch ex As Exception
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub LoadSecondItemRecord(ByVal sender As Object, ByVal e As EventArgs)
 
         ' This mirrors LoadItemRecord for the second brand. It uses its own fields, PathText and
-        ' GetSecondCombo, so the two brands never overwrite each other's state.
+        ' SecondCombo, so the two brands never overwrite each other's state.
         secondBrandMarkUp = 0
         secondBrandCode = 0
         secondBrandImportId = 0
@@ -470,9 +470,9 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
 
 
-            If GridHelper.ValidateSearchLookUpEdit(GetSecondLookUp(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(SecondLookUp, String.Empty, False, False) Then
 
-                If GetSecondLookUp().EditValue.ToString.Length > 0 Then
+                If SecondLookUp.EditValue.ToString.Length > 0 Then
 
                     queryText =
                         CallerVerifier.GetString2(-1144294668) &
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         CallerVerifier.GetString2(-1144294008) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294000), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1144294025) &
-                        CInt(GetSecondLookUp().EditValue).ToString & CallerVerifier.GetString2(-1144100262)
+                        CInt(SecondLookUp.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
                     If DataAccess.IsDirty Then
                         Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
@@ -523,9 +523,9 @@ Partial Public NotInheritable Class DataEntryForm4
                                 PathText().EditValue = dr("OffPrice")
 
                                 If dr("PerSona") = 0 Then
-                                    GetSecondCombo().EditValue = DBNull.Value
+                                    SecondCombo.EditValue = DBNull.Value
                                 Else
-                                    GetSecondCombo().EditValue = dr("PerSona")
+                                    SecondCombo.EditValue = dr("PerSona")
                                 End If
                             Catch ex As Exception
                                 GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
@@ -556,9 +556,9 @@ Partial Public NotInheritable Class DataEntryForm4
                                 PathText().EditValue = dr("OffPrice")
 
                                 If dr("PerSona") = 0 Then
-                                    GetSecondCombo().EditValue = DBNull.Value
+                                    SecondCombo.EditValue = DBNull.Value
                                 Else
-                                    GetSecondCombo().EditValue = dr("PerSona")
+                                    SecondCombo.EditValue = dr("PerSona")
                                 End If
                             Catch ex As Exception
                                 GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
@@ -603,10 +603,10 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     Private Sub OnQuantityChanged(ByVal sender As Object, ByVal e As EventArgs)
-        ' The line amount is calculated before the quantity is copied to GetSpin13. For example, 3
-        ' × 12.5 puts 37.5 into GetTextBox52.
-        MultiplyValues(GetSpin59(), TextBox30, TextBox52)
-        Spin13.EditValue = GetSpin59().EditValue
+        ' The line amount is calculated before the quantity is copied to Spin13. For example, 3
+        ' × 12.5 puts 37.5 into TextBox52.
+        MultiplyValues(PrimarySpinEdit, TextBox30, TextBox52)
+        Spin13.EditValue = PrimarySpinEdit.EditValue
     End Sub
 
     Private Sub MultiplyValues(ByVal factor1 As DevExpress.XtraEditors.TextEdit, ByVal factor2 As DevExpress.XtraEditors.TextEdit, ByVal result As DevExpress.XtraEditors.TextEdit)

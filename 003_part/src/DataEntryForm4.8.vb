@@ -13,31 +13,31 @@ Partial Public NotInheritable Class DataEntryForm4
 #Region " Calculation Functuion Zone "
 
     Private Sub OnQuantityOneChanged(sender As Object, e As EventArgs)
-        UpdateRatioFields(GetSpin59, GetTextBox30, GetTextBox52)
+        MultiplyValues(PrimarySpinEdit, TextBox30, TextBox52)
     End Sub
 
     Private Sub OnRateOneChanged(sender As Object, e As EventArgs)
         ' Both rate handlers refresh the same second group, whichever field changed.
-        UpdateRatioFields(SecondarySpinEdit, GetTextBox24, AmountTwoText)
+        MultiplyValues(SecondarySpinEdit, TextBox24, AmountTwoText)
     End Sub
 
     Private Sub OnRateTwoChanged(sender As Object, e As EventArgs)
-        UpdateRatioFields(SecondarySpinEdit, GetTextBox24, AmountTwoText)
+        MultiplyValues(SecondarySpinEdit, TextBox24, AmountTwoText)
     End Sub
 
     Private Sub OnQuantityTwoChanged(sender As Object, e As EventArgs)
-        UpdateRatioFields(GetSpin13, RateThreeText, AmountThreeText)
+        MultiplyValues(Spin13, RateThreeText, AmountThreeText)
     End Sub
 
     Private Sub OnQuantityThreeChanged(sender As Object, e As EventArgs)
-        UpdateRatioFields(GetSpin13, RateThreeText, AmountThreeText)
+        MultiplyValues(Spin13, RateThreeText, AmountThreeText)
     End Sub
 
     Private Sub DivideEditValues(sender As Object, e As EventArgs)
         Try
             ' Rate = amount / day count. If the division throws, the rate keeps its previous
             ' value.
-            GetTextBox30.EditValue = GetTextBox52.EditValue / GetSpin59.EditValue
+            TextBox30.EditValue = TextBox52.EditValue / PrimarySpinEdit.EditValue
         Catch
 
         End Try
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     Private Sub OnShowListClicked(sender As Object, e As EventArgs)
-        FormLauncher.OpenSelectedItemForm(GetCombo11)
+        FormLauncher.OpenSelectedItemForm(Combo11)
     End Sub
 
     ''' <summary>
@@ -146,27 +146,27 @@ Partial Public NotInheritable Class DataEntryForm4
 
         Label_TotalFoDay.Text = CallerVerifier.GetString2(-1143579790) + TotalDay.ToString()
 
-        If GridHelper.ValidateSearchLookUpEdit(GetLookUp54, String.Empty, False, False) Then
-            ' The day count goes into the quantity spin only when GetLookUp54 has a valid pick.
+        If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
+            ' The day count goes into the quantity spin only when LookUp54 has a valid pick.
             ' The three range captions are likewise rebuilt only for their own valid lookups.
-            GetSpin59.EditValue = TotalDay
+            PrimarySpinEdit.EditValue = TotalDay
             Label_Days.Text = Label_Days.Tag & CallerVerifier.GetString2(-1143597545) & EditTime_StartFromDate.Text & CallerVerifier.GetString2(-1143597084) & FoDate_0.Text & CallerVerifier.GetString2(-1144100262)
         End If
 
-        If GridHelper.ValidateSearchLookUpEdit(GetLookUp48, String.Empty, False, False) Then
-            GetTextBox41.Text = GetTextBox41.Tag & CallerVerifier.GetString2(-1143597545) & EditTime_StartFromDate.Text & CallerVerifier.GetString2(-1143597084) & FoDate_0.Text & CallerVerifier.GetString2(-1144100262)
+        If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
+            TextBox41.Text = TextBox41.Tag & CallerVerifier.GetString2(-1143597545) & EditTime_StartFromDate.Text & CallerVerifier.GetString2(-1143597084) & FoDate_0.Text & CallerVerifier.GetString2(-1144100262)
         End If
 
-        If GridHelper.ValidateSearchLookUpEdit(GetLookUp8, String.Empty, False, False) Then
-            GetTextBox3.Text = GetTextBox3.Tag & CallerVerifier.GetString2(-1143597545) & EditTime_StartFromDate.Text & CallerVerifier.GetString2(-1143597084) & FoDate_0.Text & CallerVerifier.GetString2(-1144100262)
+        If GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
+            TextBox3.Text = TextBox3.Tag & CallerVerifier.GetString2(-1143597545) & EditTime_StartFromDate.Text & CallerVerifier.GetString2(-1143597084) & FoDate_0.Text & CallerVerifier.GetString2(-1144100262)
         End If
     End Sub
 
     Private Sub OnDayOffsetChanged(sender As Object, e As EventArgs)
         ' A negative count is ignored. Otherwise the end becomes the start date plus N days, with
         ' the time dropped. For example, a start on the 10th and N = 3 give the 13th.
-        If GetSpin59.EditValue >= 0 Then
-            FoDate_0.DateTime = EditTime_StartFromDate.DateTime.Date.AddDays(GetSpin59.EditValue).Date
+        If PrimarySpinEdit.EditValue >= 0 Then
+            FoDate_0.DateTime = EditTime_StartFromDate.DateTime.Date.AddDays(PrimarySpinEdit.EditValue).Date
         End If
     End Sub
 
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RecalculateRatioOne(sender As Object, e As EventArgs)
         Try
             ' Rate = amount / quantity. If the division throws, the rate keeps its previous value.
-            GetTextBox24.EditValue = AmountTwoText.EditValue / SecondarySpinEdit.EditValue
+            TextBox24.EditValue = AmountTwoText.EditValue / SecondarySpinEdit.EditValue
         Catch
 
         End Try
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RecalculateRatioTwo(sender As Object, e As EventArgs)
         Try
             ' Rate = amount / quantity. If the division throws, the rate keeps its previous value.
-            RateThreeText.EditValue = AmountThreeText.EditValue / GetSpin13.EditValue
+            RateThreeText.EditValue = AmountThreeText.EditValue / Spin13.EditValue
         Catch
 
         End Try
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class DataEntryForm4
 #Region " ====== Balance QTY ======== "
     Private Sub SumAmounts()
         Try
-            ExtraText.EditValue = GetTextBox52.EditValue + AmountTwoText.EditValue + CodeText.EditValue + AmountThreeText.EditValue
+            ExtraText.EditValue = TextBox52.EditValue + AmountTwoText.EditValue + CodeText.EditValue + AmountThreeText.EditValue
             ' The balance depends on ExtraText, so it must be recomputed after the sum, never
             ' before.
             SubtractTotals()
@@ -262,9 +262,9 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     Private Sub LoadRecord(sender As Object, e As EventArgs)
-        ' GetGroup15 is locked while a part is picked and unlocked when the pick is cleared.
+        ' Group15 is locked while a part is picked and unlocked when the pick is cleared.
         If GridHelper.ValidateSearchLookUpEdit(GridLookUpEdit_PartName, String.Empty, False, False) Then
-            GetGroup15.Enabled = False
+            Group15.Enabled = False
             Try
                 ' The id passes through CInt before it is joined into the query, so only digits
                 ' and sign reach the SQL text.
@@ -276,7 +276,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     ' current values.
                     If dataReader_mysql.HasRows Then
                         dataReader_mysql.Read()
-                        GetLookUp34.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
+                        LookUp34.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
                         TextEdit_QtyPerDay.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
                         EditTime_StartFromDate.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144104745))
                         ' A null end date falls back to the start date, so the range is then zero
@@ -293,7 +293,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim dataReader_SQL As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
                     If dataReader_SQL.HasRows Then
                         dataReader_SQL.Read()
-                        GetLookUp34.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
+                        LookUp34.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
                         TextEdit_QtyPerDay.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
                         EditTime_StartFromDate.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144104745))
                         If dataReader_SQL(CallerVerifier.GetString2(-1144179718)) Is DBNull.Value Then
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 End If
                 ' The quantity is set to 1 before the second query. If that query returns no row,
                 ' the quantity stays 1, and the rate and memo keep their old values.
-                GetSpin13.EditValue = 1
+                Spin13.EditValue = 1
 
                 strData = CallerVerifier.GetString2(-1143597179) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1143597242) + CInt(GridLookUpEdit_PartName.EditValue).ToString() + CallerVerifier.GetString2(-1143597310)
 
@@ -315,9 +315,9 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim data_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
                     If data_mysql.HasRows Then
                         data_mysql.Read()
-                        GetSpin13.EditValue = data_mysql(CallerVerifier.GetString2(-1144126548))
+                        Spin13.EditValue = data_mysql(CallerVerifier.GetString2(-1144126548))
                         RateThreeText.EditValue = data_mysql(CallerVerifier.GetString2(-1144212110))
-                        GetMemo7.EditValue = data_mysql(CallerVerifier.GetString2(-1143416655))
+                        Memo7.EditValue = data_mysql(CallerVerifier.GetString2(-1143416655))
                     End If
                     data_mysql.Close()
                     data_mysql = Nothing
@@ -326,9 +326,9 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim data_sql As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
                     If data_sql.HasRows Then
                         data_sql.Read()
-                        GetSpin13.EditValue = data_sql(CallerVerifier.GetString2(-1144126548))
+                        Spin13.EditValue = data_sql(CallerVerifier.GetString2(-1144126548))
                         RateThreeText.EditValue = data_sql(CallerVerifier.GetString2(-1144212110))
-                        GetMemo7.EditValue = data_sql(CallerVerifier.GetString2(-1143416655))
+                        Memo7.EditValue = data_sql(CallerVerifier.GetString2(-1143416655))
                     End If
                     data_sql.Close()
                     data_sql = Nothing
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143596827) + ex.Message.ToString(), 10000)
             End Try
         Else
-            GetGroup15.Enabled = True
+            Group15.Enabled = True
         End If
     End Sub
 
@@ -424,12 +424,12 @@ Partial Public NotInheritable Class DataEntryForm4
                 If TotalDayArray.Count > 0 Then
                     EditStatus = True
                     DetailsGroup.Enabled = True
-                    GetCombo31.Enabled = False
+                    Combo31.Enabled = False
                     SelectionEdit.Enabled = False
                 Else
                     EditStatus = False
                     DetailsGroup.Enabled = False
-                    GetCombo31.Enabled = True
+                    Combo31.Enabled = True
                     SelectionEdit.Enabled = True
                 End If
             End If

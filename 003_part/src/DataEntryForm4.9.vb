@@ -64,30 +64,30 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The selection is cleared and the mode is set even when the document check below
             ' fails, so an invalid choice still leaves an empty selection.
             Me.selectedIds.Clear()
-            If GetMovementTypeEdit().EditValue = 1 Then
+            If MovementTypeEdit.EditValue = 1 Then
                 Me.isFirstMode = True
             Else
                 Me.isFirstMode = False
             End If
 
-            If GridHelper.ValidateLookUpEdit(GetDocumentEdit(), String.Empty, False, False) = True Then
+            If GridHelper.ValidateLookUpEdit(DocumentEdit, String.Empty, False, False) = True Then
                 ' Type 1 does not recalculate the selection here. It gets its only recalculation
                 ' at the end, after the rate lines are in.
-                If GetMovementTypeEdit().EditValue = 1 Then
+                If MovementTypeEdit.EditValue = 1 Then
                     Combo57.EditValue = FormLauncher.ColumnCount
                     Me.isFirstMode = True
-                ElseIf GetMovementTypeEdit().EditValue = 2 Then
+                ElseIf MovementTypeEdit.EditValue = 2 Then
                     Combo57.EditValue = FormLauncher.LineCount
-                    Me.RecalculateSelection(GetDocumentEdit().EditValue)
+                    Me.RecalculateSelection(DocumentEdit.EditValue)
                 Else
-                    Me.RecalculateSelection(GetDocumentEdit().EditValue)
+                    Me.RecalculateSelection(DocumentEdit.EditValue)
                     GridHelper.LoadLookUpValue(Combo57, CallerVerifier.GetString2(-1143590788))
                     Me.LoadPrimaryDirectionFromDb(Nothing, Nothing)
                     GridHelper.LoadLookUpValue(Combo11, CallerVerifier.GetString2(-1143590871))
                     Me.LoadDescription(Nothing, Nothing)
                 End If
 
-                Me.sqlText = CallerVerifier.GetString2(-1143596617) & GetDocumentEdit().EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
+                Me.sqlText = CallerVerifier.GetString2(-1143596617) & DocumentEdit.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
                 Dim rateReader As SqlClient.SqlDataReader
                 Dim oleRateReader As OleDb.OleDbDataReader
                 Dim reader As SqlClient.SqlDataReader
@@ -101,12 +101,12 @@ Partial Public NotInheritable Class DataEntryForm4
                         LookUp34.EditValue = reader(CallerVerifier.GetString2(-1144216835))
                         ' These three fields are assigned without a null check, so a NULL date
                         ' throws and ends the whole load through the catch.
-                        GetDeliveryDateEdit().DateTime = reader(CallerVerifier.GetString2(-1144104745))
-                        GetInvoiceDateEdit().DateTime = reader(CallerVerifier.GetString2(-1144179718))
+                        DeliveryDateEdit.DateTime = reader(CallerVerifier.GetString2(-1144104745))
+                        InvoiceDateEdit.DateTime = reader(CallerVerifier.GetString2(-1144179718))
                         ' A NULL in an optional field keeps the control's current value instead of
                         ' clearing it.
                         If AppHelper.IsNullOrEmptyValue(reader(CallerVerifier.GetString2(-1144226630))) = False Then
-                            GetSpecialCode1Edit().EditValue = reader(CallerVerifier.GetString2(-1144226630))
+                            SpecialCode1Edit.EditValue = reader(CallerVerifier.GetString2(-1144226630))
                         End If
                         If AppHelper.IsNullOrEmptyValue(reader(CallerVerifier.GetString2(-1144397593))) = False Then
                             FormatLookUp().EditValue = reader(CallerVerifier.GetString2(-1144397593))
@@ -125,10 +125,10 @@ Partial Public NotInheritable Class DataEntryForm4
                     If oleReader.HasRows = True Then
                         oleReader.Read()
                         LookUp34.EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
-                        GetDeliveryDateEdit().DateTime = oleReader(CallerVerifier.GetString2(-1144104745))
-                        GetInvoiceDateEdit().DateTime = oleReader(CallerVerifier.GetString2(-1144179718))
+                        DeliveryDateEdit.DateTime = oleReader(CallerVerifier.GetString2(-1144104745))
+                        InvoiceDateEdit.DateTime = oleReader(CallerVerifier.GetString2(-1144179718))
                         If AppHelper.IsNullOrEmptyValue(oleReader(CallerVerifier.GetString2(-1144226630))) = False Then
-                            GetSpecialCode1Edit().EditValue = oleReader(CallerVerifier.GetString2(-1144226630))
+                            SpecialCode1Edit.EditValue = oleReader(CallerVerifier.GetString2(-1144226630))
                         End If
                         If AppHelper.IsNullOrEmptyValue(oleReader(CallerVerifier.GetString2(-1144397593))) = False Then
                             FormatLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144397593))
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 SecondarySpinEdit().EditValue = 1
                 TextBox24.EditValue = 0.0
                 TextBox44.EditValue = String.Empty
-                Me.sqlText = CallerVerifier.GetString2(-1143597179) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143597242) & GetDocumentEdit().EditValue.ToString() & CallerVerifier.GetString2(-1143597310)
+                Me.sqlText = CallerVerifier.GetString2(-1143597179) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143597242) & DocumentEdit.EditValue.ToString() & CallerVerifier.GetString2(-1143597310)
                 If DataAccess.IsDirty = True Then
                     rateReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Me.sqlText, True)
                     If rateReader.HasRows = True Then
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class DataEntryForm4
                                 ' texts are assigned, so the stored values are what remain in
                                 ' those fields.
                                 Me.LoadRecordDetails(Nothing, Nothing)
-                                GetSpin59().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
+                                PrimarySpinEdit.EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
                                 TextBox30.EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
                                 TextBox46.EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             ElseIf rowIndex = 2 Then
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             Else
                                 ItemSearch().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails3(Nothing, Nothing)
-                                GetThirdRateSpin().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
+                                ThirdRateSpin.EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
                                 NameText().EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
                                 FilterText().EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             End If
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             If rowIndex = 1 Then
                                 LookUp54.EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails(Nothing, Nothing)
-                                GetSpin59().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
+                                PrimarySpinEdit.EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
                                 TextBox30.EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
                                 TextBox46.EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             ElseIf rowIndex = 2 Then
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             Else
                                 ItemSearch().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails3(Nothing, Nothing)
-                                GetThirdRateSpin().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
+                                ThirdRateSpin.EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
                                 NameText().EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
                                 FilterText().EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             End If
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
                 ' Runs after all rate lines are filled, so the selection reflects the loaded
                 ' lines. For types 2 and other values this is the second recalculation.
-                Me.RecalculateSelection(GetDocumentEdit().EditValue)
+                Me.RecalculateSelection(DocumentEdit.EditValue)
             End If
         Catch ex As Exception
             ' Errors are swallowed into a 10 second alert. Controls filled before the failure keep

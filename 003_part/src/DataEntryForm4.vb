@@ -64,7 +64,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents _pictureEdit02 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _button10 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupControl02 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl14 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUpEdit03 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label16 As DevExpress.XtraEditors.LabelControl
@@ -72,43 +72,43 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents _label18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit03 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit04 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label21 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button11 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _searchLookUpEdit03 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView03 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _label22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents label22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button12 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button13 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEdit05 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl23 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit06 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label24 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memoEdit01 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _searchLookUpEdit04 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView04 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _label25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl25 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUpEdit04 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl26 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' SpinEdit holds its value as Decimal, not Integer, so whole-number use depends on how the
     ''' value is converted where it is read.
     ''' </summary>
     Friend WithEvents _spinEdit01 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _button14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _buttonControl14 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupControl03 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label29 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label32 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl32 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label33 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label34 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit07 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label35 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label36 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl36 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit08 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label37 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label38 As DevExpress.XtraEditors.LabelControl
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents _button15 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _searchLookUpEdit05 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView05 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _label40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl40 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button17 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button18 As DevExpress.XtraEditors.SimpleButton
@@ -127,18 +127,18 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents _textEdit11 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label42 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit12 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl43 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit13 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label44 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _searchLookUpEdit06 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView06 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _label45 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl45 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memoEdit02 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _textEdit14 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label46 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _searchLookUpEdit07 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView07 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _label47 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl47 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUpEdit06 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label48 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _spinEdit02 As DevExpress.XtraEditors.SpinEdit
@@ -146,19 +146,19 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents _lookUpEdit07 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpEdit08 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label49 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label50 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl50 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _dateEdit03 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _label51 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _timeEdit01 As DevExpress.XtraEditors.TimeEdit
     Friend WithEvents _label52 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl53 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label54 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label55 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label56 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl56 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label57 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit16 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label58 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl58 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button19 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEdit17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label59 As DevExpress.XtraEditors.LabelControl
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents _panelControl05 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents _button21 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button22 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button23 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _buttonControl23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _label73 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit25 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label74 As DevExpress.XtraEditors.LabelControl
