@@ -516,7 +516,7 @@ Partial Public Class DateRangeFilterForm3
 
                     ' Record blocks go into the same journal file, after all header blocks. If
                     ' either table is Nothing, this section is skipped without a message.
-                    If RecordTable IsNot Nothing And RecordDetailTable IsNot Nothing Then
+                    If RecordTable IsNot Nothing And SecondRecordTable IsNot Nothing Then
                         ExportProgress.Properties.Step = 1
                         ExportProgress.Properties.PercentView = True
                         ExportProgress.Properties.Maximum = RecordTable.Rows.Count
@@ -580,7 +580,7 @@ Partial Public Class DateRangeFilterForm3
                                         Else
                                             sign = 0
                                         End If
-                                        For Each itemRow As DataRow In RecordDetailTable.Rows
+                                        For Each itemRow As DataRow In SecondRecordTable.Rows
                                             ' Items match their record on the same key column in
                                             ' both tables. An item with an empty code is logged
                                             ' and does not count towards matchCount.
@@ -666,14 +666,14 @@ Partial Public Class DateRangeFilterForm3
 
                     ' Account lines go to the first account file, one line for each row that has a
                     ' code.
-                    If AccountTable IsNot Nothing Then
+                    If ExtraTable IsNot Nothing Then
                         ExportProgress.Properties.Step = 1
                         ExportProgress.Properties.PercentView = True
-                        ExportProgress.Properties.Maximum = AccountTable.Rows.Count
+                        ExportProgress.Properties.Maximum = ExtraTable.Rows.Count
                         ExportProgress.Properties.Minimum = 0
                         ExportProgress.EditValue = 0
 
-                        For Each accountRow As DataRow In AccountTable.Rows
+                        For Each accountRow As DataRow In ExtraTable.Rows
                             ExportProgress.PerformStep()
                             ExportProgress.Update()
                             ProgressLabel.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143701864)), ExportProgress.EditValue, ExportProgress.Properties.Maximum)
@@ -956,7 +956,7 @@ Partial Public Class DateRangeFilterForm3
 
                     ' Record blocks of format two go to the second journal file, after its header
                     ' blocks.
-                    If RecordTable2 IsNot Nothing And RecordDetailTable2 IsNot Nothing Then
+                    If RecordTable2 IsNot Nothing And SecondRecordTable2 IsNot Nothing Then
                         ExportProgress.Properties.Step = 1
                         ExportProgress.Properties.PercentView = True
                         ExportProgress.Properties.Maximum = RecordTable2.Rows.Count
@@ -1014,7 +1014,7 @@ Partial Public Class DateRangeFilterForm3
                                         Else
                                             sign = 0
                                         End If
-                                        For Each itemRow As DataRow In RecordDetailTable.Rows
+                                        For Each itemRow As DataRow In SecondRecordTable2.Rows
                                             If recordRow(CallerVerifier.GetString2(-1143717373)) = itemRow(CallerVerifier.GetString2(-1143717373)) Then
                                                 If AppHelper.IsNullOrEmptyValue(itemRow(CallerVerifier.GetString2(-1143702776))) = False Then
                                                     lineNo += 1
@@ -1073,14 +1073,14 @@ Partial Public Class DateRangeFilterForm3
                     fs2.Close()
 
                     ' Account lines of format two go to the second account file.
-                    If AccountTable2 IsNot Nothing Then
+                    If ExtraTable2 IsNot Nothing Then
                         ExportProgress.Properties.Step = 1
                         ExportProgress.Properties.PercentView = True
-                        ExportProgress.Properties.Maximum = AccountTable2.Rows.Count
+                        ExportProgress.Properties.Maximum = ExtraTable2.Rows.Count
                         ExportProgress.Properties.Minimum = 0
                         ExportProgress.EditValue = 0
 
-                        For Each accountRow As DataRow In AccountTable2.Rows
+                        For Each accountRow As DataRow In ExtraTable2.Rows
                             ExportProgress.PerformStep()
                             ExportProgress.Update()
                             ProgressLabel.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143716504)), ExportProgress.EditValue, ExportProgress.Properties.Maximum)

@@ -14,6 +14,9 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     Private SecondRecordTable2 As DataTable
     Private ExtraTable2 As DataTable
     Private SqlText As String
+    ' The export's separator (from SeparatorEdit) and the messages of the rows it skipped; no piece declared them.
+    Private FieldSeparator As String
+    Private ErrorLog As String
 
     Private Function GetSourceName(sourceType As Integer) As String
         Select Case sourceType

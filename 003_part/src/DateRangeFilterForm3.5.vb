@@ -19,6 +19,8 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     Dim VariantSummaryTable As DataTable
 
     Dim TempMsgString As String
+    ' The caption format of the four item counters below; its text is not in the source, so it holds its name.
+    Dim TextCaption As String = NameOf(TextCaption)
     ''' <summary>
     ''' Returns True only when every selected pass finishes. The first missing ID or failed lookup
     ''' appends a message to TempMsgString and returns False at once. Rows added or edited before
