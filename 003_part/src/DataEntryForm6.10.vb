@@ -11,7 +11,7 @@ Partial Public NotInheritable Class DataEntryForm6
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144252570)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        If GetGridView66().DataRowCount = 0 Then
+        If gridView1.DataRowCount = 0 Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143512307)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -23,8 +23,8 @@ Partial Public NotInheritable Class DataEntryForm6
         Dim rowIndex As Integer
         Dim oleRowIndex As Integer
         Dim rowLabel As String = String.Empty
-        GetCancelButton().Visible = True
-        GetCancelButton().Text = CallerVerifier.GetString2(-1143091698)
+        CancelActionButton.Visible = True
+        CancelActionButton.Text = CallerVerifier.GetString2(-1143091698)
         Refresh()
         Try
             If DataAccess.IsDirty = True Then
@@ -38,62 +38,62 @@ Partial Public NotInheritable Class DataEntryForm6
                 transaction = connection.BeginTransaction()
                 command.Connection = connection
                 command.Transaction = transaction
-                For rowIndex = 0 To GetGridView66().DataRowCount - 1
+                For rowIndex = 0 To gridView1.DataRowCount - 1
                     Application.DoEvents()
-                    If GetCancelButton().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
+                    If CancelActionButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
                         transaction.Rollback()
                         GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143518128)), 5000)
                         Exit Sub
                     End If
                     rowLabel = CStr(rowIndex + 1) + TranslationModule.Translate(CallerVerifier.GetString2(-1143120909))
-                    GetGridView66().FocusedRowHandle = rowIndex
-                    GetGridView66().MakeRowVisible(GetGridView66().FocusedRowHandle)
+                    gridView1.FocusedRowHandle = rowIndex
+                    gridView1.MakeRowVisible(gridView1.FocusedRowHandle)
                     _itemNames.Clear()
                     Try
-                        For columnIndex = 0 To GetGridView66().Columns.Count - 1
-                            If AppHelper.IsNullOrEmptyValue(GetGridView66().GetRowCellValue(rowIndex, GetGridView66().Columns(columnIndex))) = True Then
+                        For columnIndex = 0 To gridView1.Columns.Count - 1
+                            If AppHelper.IsNullOrEmptyValue(gridView1.GetRowCellValue(rowIndex, gridView1.Columns(columnIndex))) = True Then
                                 _itemNames.Add(String.Empty)
                             Else
-                                _itemNames.Add(GetGridView66().GetRowCellValue(rowIndex, GetGridView66().Columns(columnIndex)).ToString)
+                                _itemNames.Add(gridView1.GetRowCellValue(rowIndex, gridView1.Columns(columnIndex)).ToString)
                             End If
                         Next
                     Catch : End Try
                     If _itemNames.Count > 0 Then
-                        If GetCheck51().Checked = True Then
+                        If checkEdit2.Checked = True Then
                             For itemIndex = 0 To _itemNames.Count - 1
                                 _itemNames(itemIndex) = _itemNames(itemIndex).Trim
                             Next
                         End If
-                        GetProgressBar35().PerformStep()
-                        GetProgressBar35().Update()
-                        GetLabel36().Text = _itemNames.Item(0) + CallerVerifier.GetString2(-1144118488) + _itemNames.Item(1)
+                        progressBar1.PerformStep()
+                        progressBar1.Update()
+                        labelControl12.Text = _itemNames.Item(0) + CallerVerifier.GetString2(-1144118488) + _itemNames.Item(1)
                         If _itemNames.Item(0).Length > 0 And _itemNames.Item(1).Length > 0 Then
-                            If GetPrefixCheck().Checked = True Then
-                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + GetPrefixText().Text + _itemNames.Item(GetCodeColumnEdit().EditValue - 1).PadLeft(GetText38().EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
+                            If PrefixCheck.Checked = True Then
+                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + PrefixText.Text + _itemNames.Item(CodeColumnEdit.EditValue - 1).PadLeft(textEdit12.EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
                             Else
-                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + _itemNames.Item(GetCodeColumnEdit().EditValue - 1) + CallerVerifier.GetString2(-1144101247)
+                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + _itemNames.Item(CodeColumnEdit.EditValue - 1) + CallerVerifier.GetString2(-1144101247)
                             End If
                             command.CommandText = sql
                             recordId = CInt(command.ExecuteScalar)
                             If recordId = 0 Then
-                                If GetPrefixCheck().Checked = True Then
-                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + GetPrefixText().Text + _itemNames.Item(GetCodeColumnEdit().EditValue - 1).PadLeft(GetText38().EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
+                                If PrefixCheck.Checked = True Then
+                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + PrefixText.Text + _itemNames.Item(CodeColumnEdit.EditValue - 1).PadLeft(textEdit12.EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
                                 Else
-                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + _itemNames.Item(GetCodeColumnEdit().EditValue - 1) + CallerVerifier.GetString2(-1144101247)
+                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + _itemNames.Item(CodeColumnEdit.EditValue - 1) + CallerVerifier.GetString2(-1144101247)
                                 End If
                                 command.CommandText = sql
                                 recordId = CInt(command.ExecuteScalar)
                             End If
                             If recordId > 0 Then
-                                If AppHelper.TruncateWithWarning(_itemNames.Item(GetValueColumnEdit().EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length > 0 Then
+                                If AppHelper.TruncateWithWarning(_itemNames.Item(ValueColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length > 0 Then
                                     tableName = CallerVerifier.GetString2(-1143514435)
                                     sql = recordId.ToString + CallerVerifier.GetString2(-1143421116)
-                                    If GetValueColumnEdit().EditValue > 0 Then
-                                        If AppHelper.TruncateWithWarning(_itemNames.Item(GetValueColumnEdit().EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(GetValueColumnEdit().Text, 20, GetGridView69(), TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
+                                    If ValueColumnEdit.EditValue > 0 Then
+                                        If AppHelper.TruncateWithWarning(_itemNames.Item(ValueColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
+                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(ValueColumnEdit.Text, 20, gridView2, TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
                                                       rowLabel) + CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(_itemNames.Item(GetValueColumnEdit().EditValue - 1), 20, GetGridView69(), TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
+                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(_itemNames.Item(ValueColumnEdit.EditValue - 1), 20, gridView2, TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
                                                           rowLabel) + CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class DataEntryForm6
                                         command.CommandText = sql
                                         command.ExecuteNonQuery()
                                     Catch ex As Exception
-                                        If GetContinueOnErrorCheck().Checked = False Then
+                                        If ContinueOnErrorCheck.Checked = False Then
                                             transaction.Rollback()
                                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143514505)) + CallerVerifier.GetString2(-1144108132) + ex.Message.ToString(),
                                                                 TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -111,15 +111,15 @@ Partial Public NotInheritable Class DataEntryForm6
                                         End If
                                     End Try
                                 Else
-                                    GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143527386)), _itemNames.Item(GetValueColumnEdit().EditValue - 1)),
-                                            GetGridView69(), Nothing, String.Empty, False)
+                                    GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143527386)), _itemNames.Item(ValueColumnEdit.EditValue - 1)),
+                                            gridView2, Nothing, String.Empty, False)
                                 End If
                             Else
-                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144296606)), _itemNames.Item(GetCodeColumnEdit().EditValue - 1)),
-                                                GetGridView69(), Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144296606)), _itemNames.Item(CodeColumnEdit.EditValue - 1)),
+                                                gridView2, Nothing, String.Empty, False)
                             End If
                         Else
-                            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143526973)), GetGridView69(), Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143526973)), gridView2, Nothing, String.Empty, False)
                         End If
                     End If
                 Next
@@ -127,8 +127,8 @@ Partial Public NotInheritable Class DataEntryForm6
                                    MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                     transaction.Commit()
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144501138)), TranslationModule.Translate(CallerVerifier.GetString2(-1144107304)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    If GetCheck55().Checked = True And GetText56().EditValue > 0 Then
-                        AppHost.AppHost.GetFollowUpForm().Show(Me)
+                    If checkEdit3.Checked = True And textEdit18.EditValue > 0 Then
+                        AppHost.AppHost.FollowUpForm.Show(Me)
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143514586)), TranslationModule.Translate(CallerVerifier.GetString2(-1144107304)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Else
@@ -144,64 +144,64 @@ Partial Public NotInheritable Class DataEntryForm6
                 oleTransaction = oleConnection.BeginTransaction()
                 oleCommand.Connection = oleConnection
                 oleCommand.Transaction = oleTransaction
-                For oleRowIndex = 0 To GetGridView66().DataRowCount - 1
+                For oleRowIndex = 0 To gridView1.DataRowCount - 1
                     Application.DoEvents()
-                    If GetCancelButton().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
+                    If CancelActionButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
                         oleTransaction.Rollback()
                         GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143518128)), 5000)
                         Exit Sub
                     End If
                     rowLabel = CStr(oleRowIndex + 1) + TranslationModule.Translate(CallerVerifier.GetString2(-1143120909))
-                    GetGridView66().FocusedRowHandle = oleRowIndex
-                    GetGridView66().MakeRowVisible(GetGridView66().FocusedRowHandle)
+                    gridView1.FocusedRowHandle = oleRowIndex
+                    gridView1.MakeRowVisible(gridView1.FocusedRowHandle)
                     _itemNames.Clear()
                     Try
-                        For i = 0 To GetGridView66().Columns.Count - 1
-                            If AppHelper.IsNullOrEmptyValue(GetGridView66().GetRowCellValue(oleRowIndex, GetGridView66().Columns(i))) = True Then
+                        For i = 0 To gridView1.Columns.Count - 1
+                            If AppHelper.IsNullOrEmptyValue(gridView1.GetRowCellValue(oleRowIndex, gridView1.Columns(i))) = True Then
                                 _itemNames.Add(String.Empty)
                             Else
-                                _itemNames.Add(GetGridView66().GetRowCellValue(oleRowIndex, GetGridView66().Columns(i)).ToString)
+                                _itemNames.Add(gridView1.GetRowCellValue(oleRowIndex, gridView1.Columns(i)).ToString)
                             End If
                         Next
                     Catch : End Try
                     If _itemNames.Count > 0 Then
-                        If GetCheck51().Checked = True Then
+                        If checkEdit2.Checked = True Then
                             For i = 0 To _itemNames.Count - 1
                                 _itemNames(i) = _itemNames(i).Trim
                             Next
                         End If
-                        GetProgressBar35().PerformStep()
-                        GetProgressBar35().Update()
-                        GetLabel36().Text = _itemNames.Item(0) + CallerVerifier.GetString2(-1144118488) + _itemNames.Item(1)
+                        progressBar1.PerformStep()
+                        progressBar1.Update()
+                        labelControl12.Text = _itemNames.Item(0) + CallerVerifier.GetString2(-1144118488) + _itemNames.Item(1)
                         If _itemNames.Item(0).Length > 0 And _itemNames.Item(1).Length > 0 Then
-                            If GetPrefixCheck().Checked = True Then
-                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + GetPrefixText().Text + _itemNames.Item(GetCodeColumnEdit().EditValue - 1).PadLeft(GetText38().EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
+                            If PrefixCheck.Checked = True Then
+                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + PrefixText.Text + _itemNames.Item(CodeColumnEdit.EditValue - 1).PadLeft(textEdit12.EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
                             Else
-                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + _itemNames.Item(GetCodeColumnEdit().EditValue - 1) + CallerVerifier.GetString2(-1144101247)
+                                sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527274) + _itemNames.Item(CodeColumnEdit.EditValue - 1) + CallerVerifier.GetString2(-1144101247)
                             End If
 
                             oleCommand.CommandText = sql
                             recordId = CInt(oleCommand.ExecuteScalar)
                             If recordId = 0 Then
-                                If GetPrefixCheck().Checked = True Then
-                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + GetPrefixText().Text + _itemNames.Item(GetCodeColumnEdit().EditValue - 1).PadLeft(GetText38().EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
+                                If PrefixCheck.Checked = True Then
+                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + PrefixText.Text + _itemNames.Item(CodeColumnEdit.EditValue - 1).PadLeft(textEdit12.EditValue, "0"c) + CallerVerifier.GetString2(-1144101247)
                                 Else
-                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + _itemNames.Item(GetCodeColumnEdit().EditValue - 1) + CallerVerifier.GetString2(-1144101247)
+                                    sql = CallerVerifier.GetString2(-1144515327) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143527347) + _itemNames.Item(CodeColumnEdit.EditValue - 1) + CallerVerifier.GetString2(-1144101247)
                                 End If
                                 oleCommand.CommandText = sql
                                 recordId = CInt(oleCommand.ExecuteScalar)
                             End If
                             If recordId > 0 Then
 
-                                If AppHelper.TruncateWithWarning(_itemNames.Item(GetValueColumnEdit().EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length > 0 Then
+                                If AppHelper.TruncateWithWarning(_itemNames.Item(ValueColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length > 0 Then
                                     tableName = CallerVerifier.GetString2(-1143514435)
                                     sql = recordId.ToString + CallerVerifier.GetString2(-1143421116)
-                                    If GetValueColumnEdit().EditValue > 0 Then
-                                        If AppHelper.TruncateWithWarning(_itemNames.Item(GetValueColumnEdit().EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(GetValueColumnEdit().Text, 20, GetGridView69(), TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
+                                    If ValueColumnEdit.EditValue > 0 Then
+                                        If AppHelper.TruncateWithWarning(_itemNames.Item(ValueColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
+                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(ValueColumnEdit.Text, 20, gridView2, TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
                                                       rowLabel) + CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(_itemNames.Item(GetValueColumnEdit().EditValue - 1), 20, GetGridView69(), TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
+                                            sql = sql + CallerVerifier.GetString2(-1144101247) + AppHelper.TruncateWithWarning(_itemNames.Item(ValueColumnEdit.EditValue - 1), 20, gridView2, TranslationModule.Translate(CallerVerifier.GetString2(-1144258845)), tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)),
                                                       rowLabel) + CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class DataEntryForm6
                                         oleCommand.CommandText = sql
                                         oleCommand.ExecuteNonQuery()
                                     Catch ex As Exception
-                                        If GetContinueOnErrorCheck().Checked = False Then
+                                        If ContinueOnErrorCheck.Checked = False Then
                                             oleTransaction.Rollback()
                                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143514505)) + CallerVerifier.GetString2(-1144108132) + ex.Message.ToString(),
                                                                 TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -219,15 +219,15 @@ Partial Public NotInheritable Class DataEntryForm6
                                         End If
                                     End Try
                                 Else
-                                    GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143527386)), _itemNames.Item(GetValueColumnEdit().EditValue - 1)),
-                                            GetGridView69(), Nothing, String.Empty, False)
+                                    GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143527386)), _itemNames.Item(ValueColumnEdit.EditValue - 1)),
+                                            gridView2, Nothing, String.Empty, False)
                                 End If
                             Else
-                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144296606)), _itemNames.Item(GetCodeColumnEdit().EditValue - 1)),
-                                                GetGridView69(), Nothing, String.Empty, False)
+                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144296606)), _itemNames.Item(CodeColumnEdit.EditValue - 1)),
+                                                gridView2, Nothing, String.Empty, False)
                             End If
                         Else
-                            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143526973)), GetGridView69(), Nothing, String.Empty, False)
+                            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143526973)), gridView2, Nothing, String.Empty, False)
                         End If
                     End If
                 Next
@@ -235,8 +235,8 @@ Partial Public NotInheritable Class DataEntryForm6
                                    MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                     oleTransaction.Commit()
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144501138)), TranslationModule.Translate(CallerVerifier.GetString2(-1144107304)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    If GetCheck55().Checked = True And GetText56().EditValue > 0 Then
-                        AppHost.AppHost.GetFollowUpForm().Show(Me)
+                    If checkEdit3.Checked = True And textEdit18.EditValue > 0 Then
+                        AppHost.AppHost.FollowUpForm.Show(Me)
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143514586)), TranslationModule.Translate(CallerVerifier.GetString2(-1144107304)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Else
@@ -246,17 +246,17 @@ Partial Public NotInheritable Class DataEntryForm6
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            GetCancelButton().Visible = False
-            GetCancelButton().Text = CallerVerifier.GetString2(-1144793485)
+            CancelActionButton.Visible = False
+            CancelActionButton.Text = CallerVerifier.GetString2(-1144793485)
         End Try
     End Sub
 
     Private Sub OnOpenRecordClick(sender As Object, e As EventArgs)
         Dim row As DataRow
         Try
-            row = GetGridView66().GetDataRow(GetGridView66().FocusedRowHandle)
+            row = gridView1.GetDataRow(gridView1.FocusedRowHandle)
             Dim recordId As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143527036) & row(0) & CallerVerifier.GetString2(-1144101318))
-            FormLauncher.OpenRepositoryLookUpGrid(Me, recordId, GetGrid65(), String.Empty, Nothing, False, Nothing, GetGridView66(), Nothing, Nothing)
+            FormLauncher.OpenRepositoryLookUpGrid(Me, recordId, gridControl1, String.Empty, Nothing, False, Nothing, gridView1, Nothing, Nothing)
         Catch : End Try
     End Sub
 End Class

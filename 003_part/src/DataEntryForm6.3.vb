@@ -14,7 +14,7 @@ Partial Public NotInheritable Class DataEntryForm6
             If recordId > 0 Then Return recordId
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & nameColumn & CallerVerifier.GetString2(-1143513152) &
-                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, GetGridView69(), columnCaption, GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
+                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, gridView2, columnCaption, tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
                 CallerVerifier.GetString2(-1144016215) & parentId & CallerVerifier.GetString2(-1144066343) &
                 IIf(isActive, CallerVerifier.GetString2(-1144129865), CallerVerifier.GetString2(-1144518654)) & CallerVerifier.GetString2(-1144066343) &
                 IIf(isActive, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143513241) &
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class DataEntryForm6
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143529382) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(firstNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514673) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(firstNote, 20000, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514665) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(firstNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
-                    CallerVerifier.GetString2(-1143529458) & GetEighthLookUp().EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
+                    CallerVerifier.GetString2(-1143529458) & EighthLookUp.EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
                 command.CommandText = DataAccess.ControlTypeName
                 command.ExecuteNonQuery()
             End If
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class DataEntryForm6
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143529382) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(secondNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514673) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(secondNote, 20000, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514665) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(secondNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
-                    CallerVerifier.GetString2(-1143529458) & GetSeventhLookUp().EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
+                    CallerVerifier.GetString2(-1143529458) & SeventhLookUp.EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
                 command.CommandText = DataAccess.ControlTypeName
                 command.ExecuteNonQuery()
             End If
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class DataEntryForm6
             If recordId > 0 Then Return recordId
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & nameColumn & CallerVerifier.GetString2(-1143513152) &
-                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, GetGridView69(), columnCaption, GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
+                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, gridView2, columnCaption, tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
                 CallerVerifier.GetString2(-1144016215) & parentId & CallerVerifier.GetString2(-1144066343) &
                 IIf(isActive, DataAccess.ExportFolderName, DataAccess.FalseText) & CallerVerifier.GetString2(-1144066343) &
                 IIf(isActive, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144209865) &
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class DataEntryForm6
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143529382) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(firstNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514673) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(firstNote, 20000, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514665) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(firstNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
-                    CallerVerifier.GetString2(-1143529458) & GetEighthLookUp().EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
+                    CallerVerifier.GetString2(-1143529458) & EighthLookUp.EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
                 command.CommandText = DataAccess.ControlTypeName
                 command.ExecuteNonQuery()
             End If
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class DataEntryForm6
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143529382) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(secondNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514673) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(secondNote, 20000, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
                     CallerVerifier.GetString2(-1143514665) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(secondNote, 255, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) &
-                    CallerVerifier.GetString2(-1143529458) & GetSeventhLookUp().EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
+                    CallerVerifier.GetString2(-1143529458) & SeventhLookUp.EditValue & CallerVerifier.GetString2(-1143528984) & recordId.ToString
                 command.CommandText = DataAccess.ControlTypeName
                 command.ExecuteNonQuery()
             End If
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class DataEntryForm6
             If recordId > 0 Then Return recordId
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & nameColumn & CallerVerifier.GetString2(-1144066343) & parentColumn & CallerVerifier.GetString2(-1144461203) &
-                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, GetGridView69(), columnCaption, GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
+                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, gridView2, columnCaption, tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
                 CallerVerifier.GetString2(-1144016215) & parentId & CallerVerifier.GetString2(-1144100262)
 
             command.CommandText = DataAccess.ControlTypeName
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class DataEntryForm6
             If recordId > 0 Then Return recordId
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & nameColumn & CallerVerifier.GetString2(-1144066343) & parentColumn & CallerVerifier.GetString2(-1144461203) &
-                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, GetGridView69(), columnCaption, GetTabPage67(), TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
+                AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(name, maxLength, gridView2, columnCaption, tabPage2, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), fieldLabel)) &
                 CallerVerifier.GetString2(-1144016215) & parentId & CallerVerifier.GetString2(-1144100262)
 
             command.CommandText = DataAccess.ControlTypeName

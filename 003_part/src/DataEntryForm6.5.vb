@@ -48,463 +48,463 @@ Partial Public NotInheritable Class DataEntryForm6
                     ' EditValue is an Object and is converted to String implicitly when passed to
                     ' WriteString. A value of Nothing stays Nothing, and WriteString writes no
                     ' content for it, so the setting is saved as a self-closing element.
-                    writer.WriteString(GetText3().EditValue)
+                    writer.WriteString(textEdit1.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143323445))
-                    writer.WriteString(GetText8().EditValue)
+                    writer.WriteString(textEdit2.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144232891))
                     ' Text is the editor's displayed string rather than its EditValue. The date is
                     ' therefore saved in the editor's display format, not as a date value.
-                    writer.WriteString(GetDate19().Text)
+                    writer.WriteString(dateEdit1.Text)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563161))
                     ' Checked is a Boolean, and its implicit conversion to String gives "True" or
                     ' "False". That is the form every check box takes in the file.
-                    writer.WriteString(GetCheck51().Checked)
+                    writer.WriteString(checkEdit2.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563298))
-                    writer.WriteString(GetText14().EditValue)
+                    writer.WriteString(textEdit5.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508193))
-                    writer.WriteString(GetSettingEdit06().EditValue)
+                    writer.WriteString(ExchangeRateTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143171483))
-                    writer.WriteString(GetCheck34().Checked)
+                    writer.WriteString(checkEdit1.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143171479))
-                    writer.WriteString(GetText38().EditValue)
+                    writer.WriteString(textEdit12.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143505693))
-                    writer.WriteString(GetSettingEdit09().EditValue)
+                    writer.WriteString(VatTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508602))
-                    writer.WriteString(GetText12().EditValue)
+                    writer.WriteString(textEdit4.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508980))
-                    writer.WriteString(GetText33().EditValue)
+                    writer.WriteString(textEdit11.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508975))
-                    writer.WriteString(GetText24().EditValue)
+                    writer.WriteString(textEdit8.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144233979))
                     ' The lookup's value goes through AppHelper.GetLookUpValueOrNull with False as
                     ' the second argument. Every lookup on this form uses this same call.
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetSettingLookUp13(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(ClientLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508488))
-                    writer.WriteString(GetText25().EditValue)
+                    writer.WriteString(textEdit9.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143998369))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetLookUp23(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(lookUpEdit2, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508557))
-                    writer.WriteString(GetText10().EditValue)
+                    writer.WriteString(textEdit3.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508524))
-                    writer.WriteString(GetText16().EditValue)
+                    writer.WriteString(textEdit6.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508960))
-                    writer.WriteString(GetText45().EditValue)
+                    writer.WriteString(textEdit16.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508837))
-                    writer.WriteString(GetText43().EditValue)
+                    writer.WriteString(textEdit15.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508802))
-                    writer.WriteString(GetSettingEdit20().EditValue)
+                    writer.WriteString(MaterialTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508771))
-                    writer.WriteString(GetText39().EditValue)
+                    writer.WriteString(textEdit13.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508791))
-                    writer.WriteString(GetSettingEdit22().EditValue)
+                    writer.WriteString(CustomsTaxTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144231981))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetLookUp48(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(lookUpEdit3, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143509245))
-                    writer.WriteString(GetSecondTextBox().EditValue)
+                    writer.WriteString(SecondTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144232081))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetFirstLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(FirstLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563968))
-                    writer.WriteString(GetText31().EditValue)
+                    writer.WriteString(textEdit10.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143508641))
-                    writer.WriteString(GetText56().EditValue)
+                    writer.WriteString(textEdit18.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143564250))
-                    writer.WriteString(GetText62().EditValue)
+                    writer.WriteString(textEdit19.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144227774))
                     ' This search lookup is saved through AppHelper.GetSearchLookUpText, unlike
                     ' the other lookups, which use GetLookUpValueOrNull.
-                    writer.WriteString(AppHelper.GetSearchLookUpText(GetSearchLookUp()))
+                    writer.WriteString(AppHelper.GetSearchLookUpText(SearchLookUp))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507948))
-                    writer.WriteString(GetFifthTextBox().EditValue)
+                    writer.WriteString(FifthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143509018))
                     ' This editor is saved from Text rather than EditValue, like the date editor
-                    ' above and GetSixthTextBox and GetSettingEdit61 below. Its stored form
+                    ' above and GetSixthTextBox and MonthTextBox below. Its stored form
                     ' follows what the editor displays.
-                    writer.WriteString(GetSettingEdit31().Text)
+                    writer.WriteString(ObservationsTextBox.Text)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143518902))
-                    writer.WriteString(GetSixthTextBox().Text)
+                    writer.WriteString(SixthTextBox.Text)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520090))
-                    writer.WriteString(GetEighthTextBox().EditValue)
+                    writer.WriteString(EighthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143521270))
-                    writer.WriteString(GetSettingEdit34().EditValue)
+                    writer.WriteString(ReferencePriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520036))
-                    writer.WriteString(GetSeventhTextBox().EditValue)
+                    writer.WriteString(SeventhTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519680))
-                    writer.WriteString(GetTwentiethTextBox().EditValue)
+                    writer.WriteString(TwentiethTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519542))
-                    writer.WriteString(GetSettingEdit37().EditValue)
+                    writer.WriteString(PackagingPriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519603))
-                    writer.WriteString(GetSettingEdit38().EditValue)
+                    writer.WriteString(DeliveryPriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519928))
-                    writer.WriteString(GetSettingEdit39().EditValue)
+                    writer.WriteString(UnpackingPriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520176))
-                    writer.WriteString(GetThirdTextBox().EditValue)
+                    writer.WriteString(ThirdTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520139))
-                    writer.WriteString(GetSettingEdit41().EditValue)
+                    writer.WriteString(OfficeRentTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520156))
-                    writer.WriteString(GetTwelfthTextBox().EditValue)
+                    writer.WriteString(TwelfthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520108))
-                    writer.WriteString(GetEleventhTextBox().EditValue)
+                    writer.WriteString(EleventhTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520123))
-                    writer.WriteString(GetTenthTextBox().EditValue)
+                    writer.WriteString(TenthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520073))
-                    writer.WriteString(GetNinthTextBox().EditValue)
+                    writer.WriteString(NinthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520187))
-                    writer.WriteString(GetFourthTextBox().EditValue)
+                    writer.WriteString(FourthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520061))
-                    writer.WriteString(GetFourteenthTextBox().EditValue)
+                    writer.WriteString(FourteenthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520497))
-                    writer.WriteString(GetFifteenthTextBox().EditValue)
+                    writer.WriteString(FifteenthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520420))
-                    writer.WriteString(GetSixteenthTextBox().EditValue)
+                    writer.WriteString(SixteenthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143520672))
-                    writer.WriteString(GetSettingEdit50().EditValue)
+                    writer.WriteString(FirstChpTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519628))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetEighthLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(EighthLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519490))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetSeventhLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(SeventhLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519647))
-                    writer.WriteString(GetNineteenthTextBox().EditValue)
+                    writer.WriteString(NineteenthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519509))
-                    writer.WriteString(GetSeventeenthTextBox().EditValue)
+                    writer.WriteString(SeventeenthTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143521256))
-                    writer.WriteString(GetSettingEdit55().EditValue)
+                    writer.WriteString(FirstQuantityTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143323488))
-                    writer.WriteString(GetSettingEdit56().EditValue)
+                    writer.WriteString(SecondQuantityTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144250294))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetFifthLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(FifthLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144234168))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetFourthLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(FourthLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144234065))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetThirdLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(ThirdLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144234482))
-                    writer.WriteString(AppHelper.GetLookUpValueOrNull(GetSecondLookUp(), False))
+                    writer.WriteString(AppHelper.GetLookUpValueOrNull(SecondLookUp, False))
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144209072))
-                    writer.WriteString(GetSettingEdit61().Text)
+                    writer.WriteString(MonthTextBox.Text)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1144273797))
-                    writer.WriteString(GetSecondCheckBox().Checked)
+                    writer.WriteString(SecondCheckBox.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143519804))
-                    writer.WriteString(GetSettingCheck63().Checked)
+                    writer.WriteString(AirTransportCheckBox.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143505049))
-                    writer.WriteString(GetSettingCheck64().Checked)
+                    writer.WriteString(AdminCheckBox.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143504906))
-                    writer.WriteString(GetSettingEdit65().EditValue)
+                    writer.WriteString(ContractNumberTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143504928))
-                    writer.WriteString(GetSettingEdit66().EditValue)
+                    writer.WriteString(BeneficiaryTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143505532))
-                    writer.WriteString(GetSettingCheck67().Checked)
+                    writer.WriteString(AgencyCheckBox.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143505697))
-                    writer.WriteString(GetSettingCheck68().Checked)
+                    writer.WriteString(ShippingCheckBox.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143505678))
-                    writer.WriteString(GetSettingEdit69().EditValue)
+                    writer.WriteString(ShippingTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143518724))
-                    writer.WriteString(GetFirstCheckBox().Checked)
+                    writer.WriteString(FirstCheckBox.Checked)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506631))
-                    writer.WriteString(GetSettingEdit71().EditValue)
+                    writer.WriteString(NoticesTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506562))
-                    writer.WriteString(GetSettingEdit72().EditValue)
+                    writer.WriteString(NpvTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506509))
-                    writer.WriteString(GetSettingEdit73().EditValue)
+                    writer.WriteString(NrvTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506448))
-                    writer.WriteString(GetSettingEdit74().EditValue)
+                    writer.WriteString(HubTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506891))
-                    writer.WriteString(GetSettingEdit75().EditValue)
+                    writer.WriteString(WeightRateTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506870))
-                    writer.WriteString(GetSettingEdit76().EditValue)
+                    writer.WriteString(UnpackingCodeTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506801))
-                    writer.WriteString(GetSettingEdit77().EditValue)
+                    writer.WriteString(HandlingUnitTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143506740))
-                    writer.WriteString(GetSettingEdit78().EditValue)
+                    writer.WriteString(UnpackingTransportTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507199))
-                    writer.WriteString(GetSettingEdit79().EditValue)
+                    writer.WriteString(CarnetPriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507135))
-                    writer.WriteString(GetSettingEdit80().EditValue)
+                    writer.WriteString(GuaranteePriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507071))
-                    writer.WriteString(GetSettingEdit81().EditValue)
+                    writer.WriteString(StationPriceTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507007))
-                    writer.WriteString(GetSettingEdit82().EditValue)
+                    writer.WriteString(StorageTransportTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507455))
-                    writer.WriteString(GetSettingEdit83().EditValue)
+                    writer.WriteString(CustomsTransportTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507391))
-                    writer.WriteString(GetSettingEdit84().EditValue)
+                    writer.WriteString(DomesticTransportTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507327))
-                    writer.WriteString(GetSettingEdit85().EditValue)
+                    writer.WriteString(CalibrationTransportTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507263))
-                    writer.WriteString(GetSettingEdit86().EditValue)
+                    writer.WriteString(InspectionTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507711))
-                    writer.WriteString(GetSettingEdit87().EditValue)
+                    writer.WriteString(RentTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507647))
-                    writer.WriteString(GetSettingEdit88().EditValue)
+                    writer.WriteString(CarrierTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507583))
-                    writer.WriteString(GetSettingEdit89().EditValue)
+                    writer.WriteString(OverweightFeeTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
                 Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143507519))
-                    writer.WriteString(GetSettingEdit90().EditValue)
+                    writer.WriteString(StorageFeeTextBox.EditValue)
                     writer.WriteEndElement()
                 Catch : End Try
 

@@ -36,9 +36,9 @@ Partial Public Class DataEntryForm6
     Private Sub LoadSettingsFromXml(ByVal tipOferta As Boolean)
         Try
 
-            ' The chosen path is kept in _pendingText. The current text of GetText3() is passed as
+            ' The chosen path is kept in _pendingText. The current text of textEdit1 is passed as
             ' the dialog's second argument.
-            _pendingText = AppHelper.ShowOpenFileDialog(CallerVerifier.GetString2(-1144010948), GetText3().Text)
+            _pendingText = AppHelper.ShowOpenFileDialog(CallerVerifier.GetString2(-1144010948), textEdit1.Text)
 
             ' An empty path stops the load before any field is touched.
             If _pendingText.Length = 0 Then Exit Sub
@@ -52,342 +52,342 @@ Partial Public Class DataEntryForm6
             ' empty Catch swallows that, and the control keeps its previous value. Names are
             ' matched with no namespace, so a file whose elements carry a namespace fills nothing.
             Try
-                GetText3().EditValue = root.Element(New XElement("in").Name).Value
+                textEdit1.EditValue = root.Element(New XElement("in").Name).Value
             Catch : End Try
             Try
-                GetText8().EditValue = root.Element(New XElement("tp").Name).Value
+                textEdit2.EditValue = root.Element(New XElement("tp").Name).Value
             Catch : End Try
             Try
-                GetDate19().EditValue = root.Element(New XElement("brp").Name).Value
+                dateEdit1.EditValue = root.Element(New XElement("brp").Name).Value
             Catch : End Try
             Try
                 ' Boolean.Parse accepts only "True" or "False", in any letter case, with
                 ' surrounding whitespace allowed. "1", "yes" or an empty element throw and leave
                 ' the check box as it was.
-                GetCheck51().Checked = Boolean.Parse(root.Element(New XElement("estoc").Name).Value)
+                checkEdit2.Checked = Boolean.Parse(root.Element(New XElement("estoc").Name).Value)
             Catch : End Try
             Try
-                GetText14().EditValue = root.Element(New XElement("CostTransport").Name).Value
-            Catch : End Try
-
-            Try
-                GetExchangeRateTextBox().EditValue = root.Element(New XElement("cursvalutar").Name).Value
+                textEdit5.EditValue = root.Element(New XElement("CostTransport").Name).Value
             Catch : End Try
 
             Try
-                GetCheck34().Checked = Boolean.Parse(root.Element(New XElement("ExceptImprumut").Name).Value)
+                ExchangeRateTextBox.EditValue = root.Element(New XElement("cursvalutar").Name).Value
             Catch : End Try
 
             Try
-                GetText38().EditValue = root.Element(New XElement("PretUnitarImprumut").Name).Value
+                checkEdit1.Checked = Boolean.Parse(root.Element(New XElement("ExceptImprumut").Name).Value)
             Catch : End Try
 
             Try
-                GetVatTextBox().EditValue = root.Element(New XElement("tva").Name).Value
-            Catch : End Try
-            Try
-                GetText12().EditValue = root.Element(New XElement("vendor").Name).Value
+                textEdit12.EditValue = root.Element(New XElement("PretUnitarImprumut").Name).Value
             Catch : End Try
 
             Try
-                GetText33().EditValue = root.Element(New XElement("Transporter").Name).Value
+                VatTextBox.EditValue = root.Element(New XElement("tva").Name).Value
+            Catch : End Try
+            Try
+                textEdit4.EditValue = root.Element(New XElement("vendor").Name).Value
             Catch : End Try
 
             Try
-                GetText24().EditValue = root.Element(New XElement("Taxa2").Name).Value
+                textEdit11.EditValue = root.Element(New XElement("Transporter").Name).Value
+            Catch : End Try
+
+            Try
+                textEdit8.EditValue = root.Element(New XElement("Taxa2").Name).Value
             Catch : End Try
 
             Try
                 ' Lookups get the key from AppHelper.ParseIntOrNull rather than the raw element
                 ' text.
-                GetClientLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("clientID").Name).Value)
+                ClientLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("clientID").Name).Value)
             Catch : End Try
             Try
-                GetText25().EditValue = root.Element(New XElement("FurnizorID").Name).Value
-            Catch : End Try
-
-            Try
-                GetLookUp23().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("lgcCom").Name).Value)
+                textEdit9.EditValue = root.Element(New XElement("FurnizorID").Name).Value
             Catch : End Try
 
             Try
-                GetText10().EditValue = root.Element(New XElement("individual").Name).Value
+                lookUpEdit2.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("lgcCom").Name).Value)
+            Catch : End Try
+
+            Try
+                textEdit3.EditValue = root.Element(New XElement("individual").Name).Value
             Catch : End Try
             Try
-                GetText16().EditValue = root.Element(New XElement("cantitatetotala").Name).Value
+                textEdit6.EditValue = root.Element(New XElement("cantitatetotala").Name).Value
             Catch : End Try
             Try
-                GetText45().EditValue = root.Element(New XElement("nrmanip").Name).Value
+                textEdit16.EditValue = root.Element(New XElement("nrmanip").Name).Value
             Catch : End Try
             Try
-                ' The "unitmanip" element also fills GetHandlingUnitTextBox() further down, so
+                ' The "unitmanip" element also fills HandlingUnitTextBox further down, so
                 ' renaming or removing it affects both controls.
-                GetText43().EditValue = root.Element(New XElement("unitmanip").Name).Value
+                textEdit15.EditValue = root.Element(New XElement("unitmanip").Name).Value
             Catch : End Try
 
             Try
-                GetMaterialTextBox().EditValue = root.Element(New XElement("matarial").Name).Value
+                MaterialTextBox.EditValue = root.Element(New XElement("matarial").Name).Value
             Catch : End Try
             Try
-                GetText39().EditValue = root.Element(New XElement("cantitatetotalalegatura").Name).Value
-            Catch : End Try
-
-            Try
-                GetCustomsTaxTextBox().EditValue = root.Element(New XElement("TaxaVamala").Name).Value
-            Catch : End Try
-            Try
-                GetLookUp48().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("MonedaTaxa").Name).Value)
+                textEdit13.EditValue = root.Element(New XElement("cantitatetotalalegatura").Name).Value
             Catch : End Try
 
             Try
-                GetSecondTextBox().EditValue = root.Element(New XElement("ClientTaxaVamala").Name).Value
+                CustomsTaxTextBox.EditValue = root.Element(New XElement("TaxaVamala").Name).Value
             Catch : End Try
             Try
-                GetFirstLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("MonedaTaxaClient").Name).Value)
-            Catch : End Try
-
-            Try
-                GetText31().EditValue = root.Element(New XElement("PretCatre_B").Name).Value
-            Catch : End Try
-            Try
-                GetText56().EditValue = root.Element(New XElement("garantie").Name).Value
-            Catch : End Try
-            Try
-                GetText62().EditValue = root.Element(New XElement("termenasteptare").Name).Value
+                lookUpEdit3.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("MonedaTaxa").Name).Value)
             Catch : End Try
 
             Try
-                GetSearchLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("Garantievalida").Name).Value)
+                SecondTextBox.EditValue = root.Element(New XElement("ClientTaxaVamala").Name).Value
+            Catch : End Try
+            Try
+                FirstLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("MonedaTaxaClient").Name).Value)
             Catch : End Try
 
             Try
-                GetFifthTextBox().EditValue = root.Element(New XElement("termenexpediere").Name).Value
+                textEdit10.EditValue = root.Element(New XElement("PretCatre_B").Name).Value
             Catch : End Try
             Try
-                GetObservationsTextBox().EditValue = root.Element(New XElement("observatii").Name).Value
+                textEdit18.EditValue = root.Element(New XElement("garantie").Name).Value
             Catch : End Try
-
             Try
-                GetSixthTextBox().Text = root.Element(New XElement("utiliz").Name).Value
-            Catch : End Try
-
-            Try
-                GetEighthTextBox().EditValue = root.Element(New XElement("ProcUtilizator").Name).Value
-
-
+                textEdit19.EditValue = root.Element(New XElement("termenasteptare").Name).Value
             Catch : End Try
 
             Try
-                GetReferencePriceTextBox().EditValue = root.Element(New XElement("PretReferinta").Name).Value
+                SearchLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("Garantievalida").Name).Value)
+            Catch : End Try
+
+            Try
+                FifthTextBox.EditValue = root.Element(New XElement("termenexpediere").Name).Value
+            Catch : End Try
+            Try
+                ObservationsTextBox.EditValue = root.Element(New XElement("observatii").Name).Value
+            Catch : End Try
+
+            Try
+                SixthTextBox.Text = root.Element(New XElement("utiliz").Name).Value
+            Catch : End Try
+
+            Try
+                EighthTextBox.EditValue = root.Element(New XElement("ProcUtilizator").Name).Value
 
 
             Catch : End Try
 
             Try
-                GetSeventhTextBox().EditValue = root.Element(New XElement("PretDetashare").Name).Value
-            Catch : End Try
-
-            Try
-                GetTwentiethTextBox().EditValue = root.Element(New XElement("PretMentenanta").Name).Value
-            Catch : End Try
-
-            Try
-                GetPackagingPriceTextBox().EditValue = root.Element(New XElement("PretAmbalare").Name).Value
-            Catch : End Try
-            Try
-                GetDeliveryPriceTextBox().EditValue = root.Element(New XElement("PretLivrareClient").Name).Value
-            Catch : End Try
-
-            Try
-                GetUnpackingPriceTextBox().EditValue = root.Element(New XElement("PretDezambalare").Name).Value
-            Catch : End Try
-
-            Try
-                GetThirdTextBox().EditValue = root.Element(New XElement("PretGestiune").Name).Value
-            Catch : End Try
-
-            Try
-                GetOfficeRentTextBox().EditValue = root.Element(New XElement("PretChirieBirou").Name).Value
-            Catch : End Try
-
-            Try
-                GetTwelfthTextBox().EditValue = root.Element(New XElement("PretSalariuAngajati").Name).Value
-            Catch : End Try
-
-            Try
-                GetEleventhTextBox().EditValue = root.Element(New XElement("PretDirAdm").Name).Value
-            Catch : End Try
-
-            Try
-                GetTenthTextBox().EditValue = root.Element(New XElement("PretTransportMec").Name).Value
-            Catch : End Try
-
-            Try
-                GetNinthTextBox().EditValue = root.Element(New XElement("PretTransportAerian").Name).Value
-            Catch : End Try
-
-            Try
-                GetFourthTextBox().EditValue = root.Element(New XElement("PretManipulariMarfa").Name).Value
+                ReferencePriceTextBox.EditValue = root.Element(New XElement("PretReferinta").Name).Value
 
 
             Catch : End Try
 
             Try
-                GetFourteenthTextBox().EditValue = root.Element(New XElement("PretReferinta_1").Name).Value
+                SeventhTextBox.EditValue = root.Element(New XElement("PretDetashare").Name).Value
+            Catch : End Try
+
+            Try
+                TwentiethTextBox.EditValue = root.Element(New XElement("PretMentenanta").Name).Value
+            Catch : End Try
+
+            Try
+                PackagingPriceTextBox.EditValue = root.Element(New XElement("PretAmbalare").Name).Value
+            Catch : End Try
+            Try
+                DeliveryPriceTextBox.EditValue = root.Element(New XElement("PretLivrareClient").Name).Value
+            Catch : End Try
+
+            Try
+                UnpackingPriceTextBox.EditValue = root.Element(New XElement("PretDezambalare").Name).Value
+            Catch : End Try
+
+            Try
+                ThirdTextBox.EditValue = root.Element(New XElement("PretGestiune").Name).Value
+            Catch : End Try
+
+            Try
+                OfficeRentTextBox.EditValue = root.Element(New XElement("PretChirieBirou").Name).Value
+            Catch : End Try
+
+            Try
+                TwelfthTextBox.EditValue = root.Element(New XElement("PretSalariuAngajati").Name).Value
+            Catch : End Try
+
+            Try
+                EleventhTextBox.EditValue = root.Element(New XElement("PretDirAdm").Name).Value
+            Catch : End Try
+
+            Try
+                TenthTextBox.EditValue = root.Element(New XElement("PretTransportMec").Name).Value
+            Catch : End Try
+
+            Try
+                NinthTextBox.EditValue = root.Element(New XElement("PretTransportAerian").Name).Value
+            Catch : End Try
+
+            Try
+                FourthTextBox.EditValue = root.Element(New XElement("PretManipulariMarfa").Name).Value
+
+
+            Catch : End Try
+
+            Try
+                FourteenthTextBox.EditValue = root.Element(New XElement("PretReferinta_1").Name).Value
             Catch : End Try
 
 
             Try
-                GetFifteenthTextBox().EditValue = root.Element(New XElement("PretReferinta_2").Name).Value
+                FifteenthTextBox.EditValue = root.Element(New XElement("PretReferinta_2").Name).Value
             Catch : End Try
 
 
             Try
-                GetSixteenthTextBox().EditValue = root.Element(New XElement("PretReferinta_3").Name).Value
+                SixteenthTextBox.EditValue = root.Element(New XElement("PretReferinta_3").Name).Value
             Catch : End Try
 
 
             Try
-                GetFirstChpTextBox().EditValue = root.Element(New XElement("Chp_1").Name).Value
+                FirstChpTextBox.EditValue = root.Element(New XElement("Chp_1").Name).Value
             Catch : End Try
 
             Try
-                GetEighthLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("DetashareClient").Name).Value)
+                EighthLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("DetashareClient").Name).Value)
             Catch : End Try
             Try
-                GetSeventhLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("MentenantaClient").Name).Value)
-            Catch : End Try
-
-            Try
-                GetNineteenthTextBox().EditValue = root.Element(New XElement("Chp_2").Name).Value
-            Catch : End Try
-
-
-            Try
-                GetSeventeenthTextBox().EditValue = root.Element(New XElement("Chp_3").Name).Value
+                SeventhLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("MentenantaClient").Name).Value)
             Catch : End Try
 
             Try
-                GetFirstQuantityTextBox().EditValue = root.Element(New XElement("Cant_1").Name).Value
+                NineteenthTextBox.EditValue = root.Element(New XElement("Chp_2").Name).Value
             Catch : End Try
+
+
             Try
-                GetSecondQuantityTextBox().EditValue = root.Element(New XElement("Cant_2").Name).Value
+                SeventeenthTextBox.EditValue = root.Element(New XElement("Chp_3").Name).Value
             Catch : End Try
 
             Try
-                GetMonthTextBox().Text = root.Element(New XElement("MN").Name).Value
+                FirstQuantityTextBox.EditValue = root.Element(New XElement("Cant_1").Name).Value
+            Catch : End Try
+            Try
+                SecondQuantityTextBox.EditValue = root.Element(New XElement("Cant_2").Name).Value
             Catch : End Try
 
             Try
-                GetFifthLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("AmbalareClient").Name).Value)
-            Catch : End Try
-            Try
-                GetFourthLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("LivrareClient").Name).Value)
-            Catch : End Try
-            Try
-                GetThirdLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("AsigurareClient").Name).Value)
-            Catch : End Try
-            Try
-                GetSecondLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("EtichetareClient").Name).Value)
+                MonthTextBox.Text = root.Element(New XElement("MN").Name).Value
             Catch : End Try
 
             Try
-                GetSecondCheckBox().Checked = Boolean.Parse(root.Element(New XElement("ClientTransportMec").Name).Value)
+                FifthLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("AmbalareClient").Name).Value)
+            Catch : End Try
+            Try
+                FourthLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("LivrareClient").Name).Value)
+            Catch : End Try
+            Try
+                ThirdLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("AsigurareClient").Name).Value)
+            Catch : End Try
+            Try
+                SecondLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(New XElement("EtichetareClient").Name).Value)
             Catch : End Try
 
             Try
-                GetAirTransportCheckBox().Checked = Boolean.Parse(root.Element(New XElement("ClientTransportAerian").Name).Value)
+                SecondCheckBox.Checked = Boolean.Parse(root.Element(New XElement("ClientTransportMec").Name).Value)
             Catch : End Try
 
             Try
-                GetAdminCheckBox().Checked = Boolean.Parse(root.Element(New XElement("ClientDirAdm").Name).Value)
+                AirTransportCheckBox.Checked = Boolean.Parse(root.Element(New XElement("ClientTransportAerian").Name).Value)
             Catch : End Try
 
             Try
-                GetContractNumberTextBox().EditValue = root.Element(New XElement("NrCtrBeneficiar").Name).Value
+                AdminCheckBox.Checked = Boolean.Parse(root.Element(New XElement("ClientDirAdm").Name).Value)
             Catch : End Try
 
             Try
-                GetBeneficiaryTextBox().EditValue = root.Element(New XElement("DenumireClient1").Name).Value
+                ContractNumberTextBox.EditValue = root.Element(New XElement("NrCtrBeneficiar").Name).Value
             Catch : End Try
 
             Try
-                GetAgencyCheckBox().Checked = Boolean.Parse(root.Element(New XElement("AgentieMuncA").Name).Value)
+                BeneficiaryTextBox.EditValue = root.Element(New XElement("DenumireClient1").Name).Value
             Catch : End Try
 
             Try
-                GetShippingCheckBox().Checked = Boolean.Parse(root.Element(New XElement("ClientExpeditie").Name).Value)
+                AgencyCheckBox.Checked = Boolean.Parse(root.Element(New XElement("AgentieMuncA").Name).Value)
             Catch : End Try
 
             Try
-                GetShippingTextBox().EditValue = root.Element(New XElement("Expeditie").Name).Value
+                ShippingCheckBox.Checked = Boolean.Parse(root.Element(New XElement("ClientExpeditie").Name).Value)
             Catch : End Try
 
             Try
-                GetFirstCheckBox().Checked = Boolean.Parse(root.Element(New XElement("PretContainer").Name).Value)
+                ShippingTextBox.EditValue = root.Element(New XElement("Expeditie").Name).Value
             Catch : End Try
 
             Try
-                GetNoticesTextBox().EditValue = root.Element(New XElement("AVize").Name).Value
-            Catch : End Try
-            Try
-                GetNpvTextBox().EditValue = root.Element(New XElement("NPV").Name).Value
-            Catch : End Try
-            Try
-                GetNrvTextBox().EditValue = root.Element(New XElement("NRV").Name).Value
-            Catch : End Try
-            Try
-                GetHubTextBox().EditValue = root.Element(New XElement("Hub").Name).Value
-            Catch : End Try
-            Try
-                GetWeightRateTextBox().EditValue = root.Element(New XElement("TarifGreutate").Name).Value
+                FirstCheckBox.Checked = Boolean.Parse(root.Element(New XElement("PretContainer").Name).Value)
             Catch : End Try
 
             Try
-                GetUnpackingCodeTextBox().EditValue = root.Element(New XElement("cifdesp").Name).Value
+                NoticesTextBox.EditValue = root.Element(New XElement("AVize").Name).Value
             Catch : End Try
             Try
-                ' Reads the same "unitmanip" element as GetText43() above.
-                GetHandlingUnitTextBox().EditValue = root.Element(New XElement("unitmanip").Name).Value
+                NpvTextBox.EditValue = root.Element(New XElement("NPV").Name).Value
             Catch : End Try
             Try
-                GetUnpackingTransportTextBox().EditValue = root.Element(New XElement("transportdespachetare").Name).Value
+                NrvTextBox.EditValue = root.Element(New XElement("NRV").Name).Value
             Catch : End Try
             Try
-                GetCarnetPriceTextBox().EditValue = root.Element(New XElement("pretcarnet").Name).Value
+                HubTextBox.EditValue = root.Element(New XElement("Hub").Name).Value
             Catch : End Try
             Try
-                GetGuaranteePriceTextBox().EditValue = root.Element(New XElement("pretgarantie").Name).Value
+                WeightRateTextBox.EditValue = root.Element(New XElement("TarifGreutate").Name).Value
+            Catch : End Try
+
+            Try
+                UnpackingCodeTextBox.EditValue = root.Element(New XElement("cifdesp").Name).Value
             Catch : End Try
             Try
-                GetStationPriceTextBox().EditValue = root.Element(New XElement("pretstatie").Name).Value
+                ' Reads the same "unitmanip" element as textEdit15 above.
+                HandlingUnitTextBox.EditValue = root.Element(New XElement("unitmanip").Name).Value
             Catch : End Try
             Try
-                GetStorageTransportTextBox().EditValue = root.Element(New XElement("transportdepozitare").Name).Value
+                UnpackingTransportTextBox.EditValue = root.Element(New XElement("transportdespachetare").Name).Value
             Catch : End Try
             Try
-                GetCustomsTransportTextBox().EditValue = root.Element(New XElement("transportvama").Name).Value
+                CarnetPriceTextBox.EditValue = root.Element(New XElement("pretcarnet").Name).Value
             Catch : End Try
             Try
-                GetDomesticTransportTextBox().EditValue = root.Element(New XElement("transportintern").Name).Value
+                GuaranteePriceTextBox.EditValue = root.Element(New XElement("pretgarantie").Name).Value
             Catch : End Try
             Try
-                GetCalibrationTransportTextBox().EditValue = root.Element(New XElement("transportcalibrare").Name).Value
+                StationPriceTextBox.EditValue = root.Element(New XElement("pretstatie").Name).Value
             Catch : End Try
             Try
-                GetInspectionTextBox().EditValue = root.Element(New XElement("inspectie").Name).Value
+                StorageTransportTextBox.EditValue = root.Element(New XElement("transportdepozitare").Name).Value
             Catch : End Try
             Try
-                GetRentTextBox().EditValue = root.Element(New XElement("chirie").Name).Value
+                CustomsTransportTextBox.EditValue = root.Element(New XElement("transportvama").Name).Value
             Catch : End Try
             Try
-                GetCarrierTextBox().EditValue = root.Element(New XElement("transportator").Name).Value
+                DomesticTransportTextBox.EditValue = root.Element(New XElement("transportintern").Name).Value
             Catch : End Try
             Try
-                GetOverweightFeeTextBox().EditValue = root.Element(New XElement("taxapeste").Name).Value
+                CalibrationTransportTextBox.EditValue = root.Element(New XElement("transportcalibrare").Name).Value
             Catch : End Try
             Try
-                GetStorageFeeTextBox().EditValue = root.Element(New XElement("taxadepozitare").Name).Value
+                InspectionTextBox.EditValue = root.Element(New XElement("inspectie").Name).Value
+            Catch : End Try
+            Try
+                RentTextBox.EditValue = root.Element(New XElement("chirie").Name).Value
+            Catch : End Try
+            Try
+                CarrierTextBox.EditValue = root.Element(New XElement("transportator").Name).Value
+            Catch : End Try
+            Try
+                OverweightFeeTextBox.EditValue = root.Element(New XElement("taxapeste").Name).Value
+            Catch : End Try
+            Try
+                StorageFeeTextBox.EditValue = root.Element(New XElement("taxadepozitare").Name).Value
             Catch : End Try
 
 

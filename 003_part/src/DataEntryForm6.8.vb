@@ -16,10 +16,10 @@ Partial Public NotInheritable Class DataEntryForm6
     Private Sub UpdateControlStates(ByVal sender As Object, ByVal e As EventArgs)
         Try
             LoadSettingsFromXml(False)
-            If GetText3().Text.ToString.EndsWith(CallerVerifier.GetString2(-1144010948)) Then
+            If textEdit1.Text.ToString.EndsWith(CallerVerifier.GetString2(-1144010948)) Then
                 ImportXmlWithSplash(Nothing, Nothing)
             End If
-            If GetText3().Text.ToString.EndsWith(CallerVerifier.GetString2(-1144130682)) Then
+            If textEdit1.Text.ToString.EndsWith(CallerVerifier.GetString2(-1144130682)) Then
                 LoadDelimitedFileClick(Nothing, Nothing)
             End If
             ' Runs last so page visibility follows the checkbox state that the settings load has
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class DataEntryForm6
         End Try
     End Sub
     Private Sub ToggleEnabledFromCheck(ByVal sender As Object, ByVal e As EventArgs)
-        GetGroup54().Enabled = GetCheck55().Checked
+        groupControl3.Enabled = checkEdit3.Checked
     End Sub
     Private Sub LoadDelimitedFileClick(ByVal sender As Object, ByVal e As EventArgs)
         LoadDelimitedFile()
@@ -49,17 +49,17 @@ Partial Public NotInheritable Class DataEntryForm6
             ' WriteSchema export below. Only the first table is shown; a file with no tables
             ' throws into the handler.
             data.ReadXml(fileName, XmlReadMode.ReadSchema)
-            GetGrid65().BeginUpdate()
+            gridControl1.BeginUpdate()
             Try
                 ' Columns are cleared and the source set to Nothing first so the grid rebuilds its
                 ' columns from the new table instead of keeping the old ones. EndUpdate sits in
                 ' Finally so a failed bind does not leave the grid locked.
-                GetGridView66().Columns.Clear()
-                GetGrid65().DataSource = Nothing
-                GetGrid65().DataSource = data.Tables(0)
+                gridView1.Columns.Clear()
+                gridControl1.DataSource = Nothing
+                gridControl1.DataSource = data.Tables(0)
             Finally
-                GetGrid65().EndUpdate()
-                GetGrid65().ForceInitialize()
+                gridControl1.EndUpdate()
+                gridControl1.ForceInitialize()
             End Try
 
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143322409)), 5000)
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class DataEntryForm6
             If fileName.Length = 0 Then Return
             ' Only a DataTable source can be written here. Any other source type throws on this
             ' conversion and is reported by the message box below.
-            Dim table As DataTable = GetGrid65().DataSource
+            Dim table As DataTable = gridControl1.DataSource
             table.WriteXml(fileName, XmlWriteMode.WriteSchema)
             GridHelper.ShowWarningNotice(TranslationModule.Translate(CallerVerifier.GetString2(-1144788953)))
         Catch ex As Exception
@@ -81,16 +81,16 @@ Partial Public NotInheritable Class DataEntryForm6
         End Try
     End Sub
     Private Sub DeleteSelectedRowsClick(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.DeleteSelectedRows(GetGridView66())
+        GridHelper.DeleteSelectedRows(gridView1)
     End Sub
     Private Sub ClearGridSelection(ByVal sender As Object, ByVal e As EventArgs)
-        GetGridView66().ClearSelection()
+        gridView1.ClearSelection()
     End Sub
     Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs)
-        GetGridView66().SelectAll()
+        gridView1.SelectAll()
     End Sub
     Private Sub HandleGridKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
-        If e.KeyCode = Keys.Delete Then GridHelper.DeleteSelectedRows(GetGridView66())
+        If e.KeyCode = Keys.Delete Then GridHelper.DeleteSelectedRows(gridView1)
     End Sub
     Private Sub ExportXmlClick(ByVal sender As Object, ByVal e As EventArgs)
         ExportXmlGridData(Nothing, Nothing)
@@ -99,34 +99,34 @@ Partial Public NotInheritable Class DataEntryForm6
         ImportXmlGridData(Nothing, Nothing)
     End Sub
     Private Sub ResetDataClick(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.BindNoteColumn(GetGrid68(), GetGridView69(), False)
-        GetTabPage67().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
+        GridHelper.BindNoteColumn(gridControl2, gridView2, False)
+        tabPage2.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
     End Sub
     Private Sub DeleteSelectedRecords(ByVal sender As Object, ByVal e As EventArgs)
-        GridHelper.ExportGridToFile(GetGridView69(), GetProgressBar35(), GetLabel36(), False, String.Empty, False)
+        GridHelper.ExportGridToFile(gridView2, progressBar1, labelControl12, False, String.Empty, False)
     End Sub
     Private Sub ShowDetailForm(ByVal sender As Object, ByVal e As EventArgs)
         ' Keeps one instance: if the owned form is already open it is activated and nothing new is
         ' created.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143569532)) Then Exit Sub
-        Dim detailForm As ColumnBulkEditForm = New ColumnBulkEditForm(GetGridView66(), GetGridView69())
+        Dim detailForm As ColumnBulkEditForm = New ColumnBulkEditForm(gridView1, gridView2)
         AddOwnedForm(detailForm)
         detailForm.Show()
     End Sub
     Private Sub ShowLookupPopup(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            GetSearchLookUp().Properties.PopulateViewColumns()
+            SearchLookUp.Properties.PopulateViewColumns()
             ' If PopulateViewColumns yields no columns, indexing column 0 throws and the popup is
             ' not shown.
-            GetSearchLookUp().Properties.View.Columns(0).Visible = False
-            GetSearchLookUp().Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
-            GetSearchLookUp().Properties.View.BestFitColumns()
-            GetSearchLookUp().ShowPopup()
+            SearchLookUp.Properties.View.Columns(0).Visible = False
+            SearchLookUp.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            SearchLookUp.Properties.View.BestFitColumns()
+            SearchLookUp.ShowPopup()
         Catch
         End Try
     End Sub
     Private Sub ToggleAdvancedPanels(ByVal sender As Object, ByVal e As EventArgs)
-        SetPagesVisible(GetFirstCheckBox().Checked)
+        SetPagesVisible(FirstCheckBox.Checked)
     End Sub
     ''' <summary>
     ''' The pages and controls move together. If one step throws, the ones after it keep their old
@@ -134,22 +134,22 @@ Partial Public NotInheritable Class DataEntryForm6
     ''' </summary>
     Private Sub SetPagesVisible(ByVal visible As Boolean)
         Try
-            GetSecondTabPage().PageVisible = visible
-            GetThirdTabPage().PageVisible = visible
-            GetFourthTabPage().PageVisible = visible
-            GetFifthTabPage().PageVisible = visible
-            GetSubmitButton().Visible = visible
-            GetSixthTextBox().Visible = visible
-            GetSeventhLabel().Visible = visible
+            SecondTabPage.PageVisible = visible
+            ThirdTabPage.PageVisible = visible
+            FourthTabPage.PageVisible = visible
+            FifthTabPage.PageVisible = visible
+            simpleButton12.Visible = visible
+            SixthTextBox.Visible = visible
+            SeventhLabel.Visible = visible
         Catch
         End Try
     End Sub
     Private Sub SetLinkText(ByVal sender As Object, ByVal e As EventArgs)
-        GetFolderPathEdit().Text = AppHelper.BrowseForFolderUntilValid(CallerVerifier.GetString2(-1144055172))
+        FolderPathEdit.Text = AppHelper.BrowseForFolderUntilValid(CallerVerifier.GetString2(-1144055172))
     End Sub
     Private Sub OpenLink(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Process.Start(CallerVerifier.GetString2(-1144131564), String.Format(CallerVerifier.GetString2(-1144131079), GetFolderPathEdit().Text))
+            Process.Start(CallerVerifier.GetString2(-1144131564), String.Format(CallerVerifier.GetString2(-1144131079), FolderPathEdit.Text))
         Catch
         End Try
     End Sub
@@ -180,11 +180,11 @@ Partial Public NotInheritable Class DataEntryForm6
     End Function
     Private Sub LoadDelimitedFile()
         Try
-            If GetText3().Text.Length = 0 Then
+            If textEdit1.Text.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788323)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Return
             End If
-            If Not File.Exists(GetText3().Text) Then
+            If Not File.Exists(textEdit1.Text) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788412)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class DataEntryForm6
             resultTable.TableName = CallerVerifier.GetString2(-1143322379)
             ' Only this line decides the column count. Columns are named with the prefix plus a
             ' 1-based index, so three fields give suffixes 1, 2 and 3.
-            Dim firstLine As String = AppHelper.ReadLineAtIndex(GetText3().Text, 1, True)
+            Dim firstLine As String = AppHelper.ReadLineAtIndex(textEdit1.Text, 1, True)
 
             If firstLine = String.Empty Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143528426)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -202,31 +202,31 @@ Partial Public NotInheritable Class DataEntryForm6
             Dim fields() As String
             ' CChar keeps just the first character of the separator text, so a separator typed as
             ' ";;" splits on ";".
-            fields = firstLine.Split(CChar(GetText8().Text))
+            fields = firstLine.Split(CChar(textEdit2.Text))
             Dim columnCount As Integer = fields.Count
             For i As Integer = 0 To fields.Count - 1
                 DataAccess.AddStringColumn(resultTable, CallerVerifier.GetString2(-1143528037) + (i + 1).ToString(), True, 0, String.Empty, String.Empty, -1)
             Next
             ' When this check fails, the grid keeps its previous data.
-            If AppHelper.IsFileAccessible(GetText3().Text) Then
+            If AppHelper.IsFileAccessible(textEdit1.Text) Then
                 ' The reader uses the code page typed by the user, not DetectFileEncoding.
                 ' Non-numeric or unknown code pages throw into the outer handler.
-                Dim reader As New IO.StreamReader(GetText3().Text, System.Text.Encoding.GetEncoding(System.Convert.ToInt32(GetCodePageEdit().Text)))
-                GetProgressBar35().Properties.Step = 1
-                GetProgressBar35().Properties.PercentView = False
+                Dim reader As New IO.StreamReader(textEdit1.Text, System.Text.Encoding.GetEncoding(System.Convert.ToInt32(CodePageEdit.Text)))
+                progressBar1.Properties.Step = 1
+                progressBar1.Properties.PercentView = False
                 ' The maximum comes from the row-count field. PerformStep runs once for every line
                 ' read, blank lines included.
-                GetProgressBar35().Properties.Maximum = CInt(GetText21().EditValue)
-                GetProgressBar35().Properties.Minimum = 0
-                GetProgressBar35().EditValue = 0
+                progressBar1.Properties.Maximum = CInt(textEdit7.EditValue)
+                progressBar1.Properties.Minimum = 0
+                progressBar1.EditValue = 0
                 Do While Not reader.EndOfStream
                     Dim line As String = reader.ReadLine
-                    GetProgressBar35().PerformStep()
-                    GetProgressBar35().Refresh()
+                    progressBar1.PerformStep()
+                    progressBar1.Refresh()
 
                     ' Empty lines, and lines rejected by TextUtil.AreAllBlank, add no row.
                     If line.Length > 0 Then
-                        fields = line.Split(CChar(GetText8().Text))
+                        fields = line.Split(CChar(textEdit2.Text))
                         If Not TextUtil.AreAllBlank(fields) Then
                             Dim row As DataRow = resultTable.NewRow()
                             For i As Integer = 0 To fields.Count - 1
@@ -249,13 +249,13 @@ Partial Public NotInheritable Class DataEntryForm6
                     End If
                 Loop
                 reader.Close()
-                GetGrid65().BeginUpdate()
+                gridControl1.BeginUpdate()
                 Try
-                    GetGridView66().Columns.Clear()
-                    GetGrid65().DataSource = Nothing
-                    GetGrid65().DataSource = resultTable
+                    gridView1.Columns.Clear()
+                    gridControl1.DataSource = Nothing
+                    gridControl1.DataSource = resultTable
                 Finally
-                    GetGrid65().EndUpdate()
+                    gridControl1.EndUpdate()
                 End Try
             End If
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143322409)), 5000)
@@ -265,11 +265,11 @@ Partial Public NotInheritable Class DataEntryForm6
     End Sub
     Private Sub ImportXmlWithSplash(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If GetText3().Text.Length = 0 Then
+            If textEdit1.Text.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788323)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Return
             End If
-            If Not File.Exists(GetText3().Text) Then
+            If Not File.Exists(textEdit1.Text) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788412)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If
@@ -279,16 +279,16 @@ Partial Public NotInheritable Class DataEntryForm6
             Dim data As DataSet = New DataSet
             ' InferSchema builds tables from element names. The table shown is the one named in
             ' the sixth text box.
-            data.ReadXml(GetText3().Text, XmlReadMode.InferSchema)
-            GetGrid65().BeginUpdate()
+            data.ReadXml(textEdit1.Text, XmlReadMode.InferSchema)
+            gridControl1.BeginUpdate()
             Try
-                GetGridView66().Columns.Clear()
-                GetGrid65().DataSource = Nothing
-                GetGrid65().DataSource = data.Tables(GetSixthTextBox().Text).DefaultView
+                gridView1.Columns.Clear()
+                gridControl1.DataSource = Nothing
+                gridControl1.DataSource = data.Tables(SixthTextBox.Text).DefaultView
             Catch tableError As Exception
-                XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143528080)), GetSixthTextBox().Text, CallerVerifier.GetString2(-1144108132), tableError.Message), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143528080)), SixthTextBox.Text, CallerVerifier.GetString2(-1144108132), tableError.Message), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Finally
-                GetGrid65().EndUpdate()
+                gridControl1.EndUpdate()
             End Try
 
             ' Runs after binding so captions number the columns of the new source.
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class DataEntryForm6
     Private Sub ParseXmlNodes()
         Try
             Dim dpv As XmlDocument = New XmlDocument
-            dpv.Load(GetText3().Text)
+            dpv.Load(textEdit1.Text)
             Dim tt As String
             Dim dddd As String
 
@@ -326,18 +326,18 @@ Partial Public NotInheritable Class DataEntryForm6
     End Sub
     Private Sub RenumberColumnCaptions(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            For i As Integer = 0 To GetGridView66().Columns.Count - 1
+            For i As Integer = 0 To gridView1.Columns.Count - 1
                 ' Caption becomes position + separator + old caption, or + FieldName when the
                 ' caption is empty. Calling this again adds another prefix, for example "1" + sep
                 ' + "1" + sep + name.
-                GetGridView66().Columns(i).Caption = (i + 1).ToString + CallerVerifier.GetString2(-1144519632) & IIf(GetGridView66().Columns(i).Caption = String.Empty, GetGridView66().Columns(i).FieldName, GetGridView66().Columns(i).Caption)
+                gridView1.Columns(i).Caption = (i + 1).ToString + CallerVerifier.GetString2(-1144519632) & IIf(gridView1.Columns(i).Caption = String.Empty, gridView1.Columns(i).FieldName, gridView1.Columns(i).Caption)
             Next
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143527779) + ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub ToggleControlVisibility(ByVal sender As Object, ByVal e As EventArgs)
-        GetColumnSearchControl().Visible = GetSecondCheckBox().Checked
+        ColumnSearchControl.Visible = SecondCheckBox.Checked
     End Sub
 
     Private Sub SearchColumnsByInput(ByVal sender As Object, ByVal e As EventArgs)
@@ -346,21 +346,21 @@ Partial Public NotInheritable Class DataEntryForm6
             Dim ss As String = InputBox(TranslationModule.Translate(CallerVerifier.GetString2(-1143527831)), TranslationModule.Translate(CallerVerifier.GetString2(-1143527888)), CallerVerifier.GetString2(-1144235139), 300, 300)
             ' InputBox returns an empty string on Cancel, so cancelling changes nothing.
             If ss.Length > 0 Then
-                GetColumnIndexesEdit().Text = String.Empty
+                ColumnIndexesEdit.Text = String.Empty
                 Dim khh As GridColumn
-                For i As Integer = 0 To GetGridView66().Columns.Count - 1
-                    khh = GetGridView66().Columns(i)
+                For i As Integer = 0 To gridView1.Columns.Count - 1
+                    khh = gridView1.Columns(i)
                     ' Contains is a case-sensitive ordinal match.
                     If khh.Caption.Contains(ss) Then
                         ' Hidden columns have VisibleIndex -1 and so are listed as 0.
-                        GetColumnIndexesEdit().Text &= khh.VisibleIndex + 1 & CallerVerifier.GetString2(-1144066343)
+                        ColumnIndexesEdit.Text &= khh.VisibleIndex + 1 & CallerVerifier.GetString2(-1144066343)
                     End If
                 Next
 
-                If GetColumnIndexesEdit().Text.Length > 0 Then
+                If ColumnIndexesEdit.Text.Length > 0 Then
                     ' Only the last character is removed, which strips the separator appended
                     ' after the final match.
-                    GetColumnIndexesEdit().Text = GetColumnIndexesEdit().Text.Substring(0, GetColumnIndexesEdit().Text.Length - 1)
+                    ColumnIndexesEdit.Text = ColumnIndexesEdit.Text.Substring(0, ColumnIndexesEdit.Text.Length - 1)
                 End If
             End If
         Catch ex As Exception

@@ -41,40 +41,40 @@ Partial Public Class DataEntryForm6
             Dim iCountFilesDeleted As Integer = 0
             Dim va() As String = Me.TextEdit2.Text.Split(","c)
 
-            If Me.GetGridView66().DataRowCount > 0 Then
+            If Me.gridView1.DataRowCount > 0 Then
                 Me.LabelControl25.Visible = True
                 Me.Refresh()
-                Me.ProgressBarControl1.Properties.Step = 1
-                Me.ProgressBarControl1.Properties.PercentView = False
-                Me.ProgressBarControl1.Properties.Maximum = Me.GetGridView66().DataRowCount
-                Me.ProgressBarControl1.Properties.Minimum = 0
-                Me.ProgressBarControl1.EditValue = 0
-                GridHelper.BindNoteColumn(Me.GetGridView69().GridControl, Me.GetGridView69(), False)
+                Me.progressBar1.Properties.Step = 1
+                Me.progressBar1.Properties.PercentView = False
+                Me.progressBar1.Properties.Maximum = Me.gridView1.DataRowCount
+                Me.progressBar1.Properties.Minimum = 0
+                Me.progressBar1.EditValue = 0
+                GridHelper.BindNoteColumn(Me.gridView2.GridControl, Me.gridView2, False)
 
-                For i = 0 To Me.GetGridView66().DataRowCount - 1
+                For i = 0 To Me.gridView1.DataRowCount - 1
                     Application.DoEvents()
 
                     If Me.LabelControl25.Visible = False Then Exit Sub
                     StrStatus = (i + 1).ToString + "/"
-                    Me.ProgressBarControl1.PerformStep()
-                    Me.ProgressBarControl1.Update()
+                    Me.progressBar1.PerformStep()
+                    Me.progressBar1.Update()
                     Application.DoEvents()
                     Me.LabelControl28.Text = StrStatus
                     Me.Refresh()
 
 
-                    Me.GetGridView66().FocusedRowHandle = i
-                    Me.GetGridView66().MakeRowVisible(Me.GetGridView66().FocusedRowHandle)
+                    Me.gridView1.FocusedRowHandle = i
+                    Me.gridView1.MakeRowVisible(Me.gridView1.FocusedRowHandle)
                     For jj = 0 To va.Length - 1
-                        If Convert.ToInt32(va(jj)) - 1 >= Me.GetGridView66().Columns.Count Then
-                            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("ستونی با مشخصه ی {0} وجود ندارد! آخرین ستون دارای شماره {1} است."), Convert.ToInt32(va(jj)) - 1, Me.GetGridView66().Columns.Count), TranslationModule.Translate("اسپیکو"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        If Convert.ToInt32(va(jj)) - 1 >= Me.gridView1.Columns.Count Then
+                            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("ستونی با مشخصه ی {0} وجود ندارد! آخرین ستون دارای شماره {1} است."), Convert.ToInt32(va(jj)) - 1, Me.gridView1.Columns.Count), TranslationModule.Translate("اسپیکو"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Else
-                            Dim fgr As DevExpress.XtraGrid.Columns.GridColumn = Me.GetGridView66().Columns(Convert.ToInt32(va(jj)) - 1)
+                            Dim fgr As DevExpress.XtraGrid.Columns.GridColumn = Me.gridView1.Columns(Convert.ToInt32(va(jj)) - 1)
 
 
-                            If AppHelper.IsNullOrEmptyValue(Me.GetGridView66().GetRowCellValue(i, fgr)) = False Then
+                            If AppHelper.IsNullOrEmptyValue(Me.gridView1.GetRowCellValue(i, fgr)) = False Then
 
-                                Dim aas As String = CStr(Me.GetGridView66().GetRowCellValue(i, fgr))
+                                Dim aas As String = CStr(Me.gridView1.GetRowCellValue(i, fgr))
                                 Me.LabelControl28.Text = StrStatus + "    |     " + aas
                                 Me.Refresh()
 
@@ -82,7 +82,7 @@ Partial Public Class DataEntryForm6
                                 Dim fgn = Path.Combine(Me.TextEdit1.Text, fff)
 
                                 If System.IO.File.Exists(fgn) Then
-                                    GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("فایل {0} وجود دارد و قابل حدف نیست."), fgn), Me.GetGridView69(), Nothing, String.Empty, False)
+                                    GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("فایل {0} وجود دارد و قابل حدف نیست."), fgn), Me.gridView2, Nothing, String.Empty, False)
                                     iCountFileInFolder = iCountFileInFolder + 1
 
                                     Me.LabelControl34.Text = TranslationModule.Translate("تعداد اسکن شده ها") + "    |     " + iCountFileInFolder.ToString
@@ -92,7 +92,7 @@ Partial Public Class DataEntryForm6
                                     Me.Refresh()
                                     Application.DoEvents()
                                     If up = String.Empty Then
-                                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("فایل {0} وجود ندارد و قابل حدف نیست."), fgn), Me.GetGridView69(), Nothing, String.Empty, False)
+                                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("فایل {0} وجود ندارد و قابل حدف نیست."), fgn), Me.gridView2, Nothing, String.Empty, False)
                                         iCountFileInFolder = iCountFileInFolder + 1
 
                                         Me.LabelControl34.Text = TranslationModule.Translate("تعداد اسکن شده ها") + "    |     " + iCountFileInFolder.ToString
@@ -102,7 +102,7 @@ Partial Public Class DataEntryForm6
                                         iCountFilesDeleted = iCountFilesDeleted + 1
                                         Me.LabelControl36.Text = TranslationModule.Translate("تعداد حذف شده ها") + "    |     " + iCountFilesDeleted.ToString
 
-                                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("فایل {0} حذف شد. ({1})"), fgn, up), Me.GetGridView69(), Nothing, String.Empty, False)
+                                        GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("فایل {0} حذف شد. ({1})"), fgn, up), Me.gridView2, Nothing, String.Empty, False)
                                     End If
 
 
