@@ -204,7 +204,7 @@ Partial Public NotInheritable Class RecordEditorForm15
       PrintButtonItem().Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144000099)), DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143769599) & CStr(_recordId) & CallerVerifier.GetString2(-1144100262)))
       ResetItem.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144849797)), DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143769127) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262)))
     Catch ex As Exception : GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
-    Finally : UpdateBarCaptions() : RecentMenuItem.ClearLinks() : TranslationModule.TranslateForm(Me, MainBarManager(), Nothing) : End Try
+    Finally : UpdateBarCaptions() : RecentMenuItem.ClearLinks() : TranslationModule.TranslateForm(Me, ToolbarManager(), Nothing) : End Try
   End Sub
 
   ''' <summary>
