@@ -3,43 +3,6 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class DataEntryForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents detailGroup2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents categoryLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents nameEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents firstButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents firstLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents secondLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents secondLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents secondEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents secondButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents sectorStatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorStatusLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents fourthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorRegionTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents sectorCloseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents fifthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents fourthLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents sectorSizeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents fourthEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents fourthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents sectorDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents fifthLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents eighthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents fifthEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents fifthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents sectorExportButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents sectorEmailButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents eighthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ninthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorFaxTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents sectorPhoneLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorPhoneTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents eleventhLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents eighthEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ninthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents sectorInfoButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents isActiveCheck As DevExpress.XtraEditors.CheckEdit
-
     Private _masterDeletedKeys As List(Of String)
 
     Private Sub HandleFormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -66,15 +29,15 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             If _isDirty Then Return True
             ' An empty grid skips this loop, so only the flags and key lists decide.
-            For i As Integer = 0 To GetMainGridView.DataRowCount - 1
-                _currentRow = GetMainGridView.GetDataRow(i)
+            For i As Integer = 0 To _mainGridView.DataRowCount - 1
+                _currentRow = _mainGridView.GetDataRow(i)
                 If Not (_currentRow.RowState = DataRowState.Unchanged) Then
                     Return True
                 End If
             Next
             If _masterDeletedKeys.Count > 0 Then Return True
-            For i As Integer = 0 To GetSecondGridView.DataRowCount - 1
-                _currentRow = GetSecondGridView.GetDataRow(i)
+            For i As Integer = 0 To _historyGridView.DataRowCount - 1
+                _currentRow = _historyGridView.GetDataRow(i)
                 If Not (_currentRow.RowState = DataRowState.Unchanged) Then
                     Return True
                 End If

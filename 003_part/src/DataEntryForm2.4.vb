@@ -98,12 +98,12 @@ Partial Public NotInheritable Class DataEntryForm2
             End If
             ' set edit masks from the saved settings
             If DataAccess.SettingsKey.GetValue("EDIT_MASKUP", String.Empty) <> String.Empty Then
-                GetTextEdit4.Properties.Mask.EditMask = "n" & DataAccess.SettingsKey.GetValue("EDIT_MASKUP", String.Empty)
-                GetTextEdit4.Properties.Mask.MaskType = MaskType.Numeric
+                TextEdit4.Properties.Mask.EditMask = "n" & DataAccess.SettingsKey.GetValue("EDIT_MASKUP", String.Empty)
+                TextEdit4.Properties.Mask.MaskType = MaskType.Numeric
             Else
                 If MainMenuHelper.HostName.Length > 0 Then
-                    GetTextEdit4.Properties.Mask.EditMask = "n" + MainMenuHelper.HostName
-                    GetTextEdit4.Properties.Mask.MaskType = MaskType.Numeric
+                    TextEdit4.Properties.Mask.EditMask = "n" + MainMenuHelper.HostName
+                    TextEdit4.Properties.Mask.MaskType = MaskType.Numeric
                 End If
             End If
             ' The quantity mask follows the same rule as above: "n" plus EDIT_MASKQTY, or else
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' The Finally block runs even after Close above, so translation and the cursor reset
             ' always happen.
             bjl_ctl_format.ClearLinks()
-            TranslationModule.TranslateForm(Me, BarManager, Nothing)
+            TranslationModule.TranslateForm(Me, _barManager, Nothing)
             Me.Cursor = Cursors.Arrow
         End Try
     End Sub
@@ -205,9 +205,9 @@ Partial Public NotInheritable Class DataEntryForm2
             ' fill in controls with default values
             GridHelper.FillControlValues(0, Me, _controls, KeyFieldValues)
 
-            ' The title uses GetTextEdit4 and dte_ctl_doc_date, so it must be built after the
+            ' The title uses TextEdit4 and dte_ctl_doc_date, so it must be built after the
             ' controls are filled.
-            Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)) + "" + GetTextEdit4.Text + " on " + dte_ctl_doc_date.Text
+            Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)) + "" + TextEdit4.Text + " on " + dte_ctl_doc_date.Text
 
             ' refresh grids
             RefreshData(True)
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ParentTableName = "CLIENT_NUM_ENV"
             _exportFolder = "WHERE CLIENT_NUM = " + _recordId.ToString + ""
             _groupKey = DataAccess.JoinNonEmpty(ParentTableName, _exportFolder, String.Empty)
-            GetMainGrid.DataSource = DataAccess2.FillDataTable(_groupKey, "CLIENT_NAME")
+            _mainGrid.DataSource = DataAccess2.FillDataTable(_groupKey, "CLIENT_NAME")
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error checking long description. " + ex.Message.ToString, 10000)
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ChildKeyColumn = "CLIENT_NUM_ENV"
             _childCondition = "WHERE CLIENT_NUM = " + _recordId.ToString + ""
             _childQuery = DataAccess.JoinNonEmpty(ChildKeyColumn, _childCondition, String.Empty)
-            GetSecondGrid.DataSource = DataAccess2.FillDataTable(_childQuery, "CLIENT_NAME")
+            _historyGrid.DataSource = DataAccess2.FillDataTable(_childQuery, "CLIENT_NAME")
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error checking long description. " + ex.Message.ToString, 10000)
@@ -290,8 +290,8 @@ Partial Public NotInheritable Class DataEntryForm2
                 LoadSummaryData()
 
                 ' apply the column layout of both grids
-                GridHelper.ApplyColumnLayout(GetMainGridView, MainTableDescriptor, MainFieldList)
-                GridHelper.ApplyColumnLayout(GetSecondGridView, ChildTableDescriptor, ChildFieldList)
+                GridHelper.ApplyColumnLayout(_mainGridView, MainTableDescriptor, MainFieldList)
+                GridHelper.ApplyColumnLayout(_historyGridView, ChildTableDescriptor, ChildFieldList)
 
                 ' set grid formatting correct
                 BindLookupEditors()
@@ -302,8 +302,8 @@ Partial Public NotInheritable Class DataEntryForm2
                     UpdateCaptions()
                 End If
             Else
-                GetMainGrid.DataSource = Nothing
-                GetSecondGrid.DataSource = Nothing
+                _mainGrid.DataSource = Nothing
+                _historyGrid.DataSource = Nothing
             End If
 
             ' UpdateFilterTag must run before LoadDetailFields, which validates ec_ctl_created_by
@@ -340,11 +340,11 @@ Partial Public NotInheritable Class DataEntryForm2
                     If da.HasRows Then
                         da.Read()
                         sc_ctl_lastedit_by.Text = da("PARENT_ASN")
-                        GetTextEdit1.Text = da(CallerVerifier.GetString2(-1144489344))
-                        GetThirdTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
-                        GetTextEdit5.Text = da(CallerVerifier.GetString2(-1142104741))
-                        GetPrimaryTextEdit.Text = da(CallerVerifier.GetString2(-1144489285))
-                        GetSecondTextEdit.Text = da(CallerVerifier.GetString2(-1144489292))
+                        TextEdit1.Text = da(CallerVerifier.GetString2(-1144489344))
+                        ThirdTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
+                        TextEdit5.Text = da(CallerVerifier.GetString2(-1142104741))
+                        PrimaryTextEdit.Text = da(CallerVerifier.GetString2(-1144489285))
+                        SecondTextEdit.Text = da(CallerVerifier.GetString2(-1144489292))
                     End If
                     da.Close()
                     da = Nothing
@@ -357,11 +357,11 @@ Partial Public NotInheritable Class DataEntryForm2
                     If da.HasRows Then
                         da.Read()
                         sc_ctl_lastedit_by.Text = da("PARENT_ASN")
-                        GetTextEdit1.Text = da(CallerVerifier.GetString2(-1144489344))
-                        GetThirdTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
-                        GetTextEdit5.Text = da(CallerVerifier.GetString2(-1142104741))
-                        GetPrimaryTextEdit.Text = da(CallerVerifier.GetString2(-1144489285))
-                        GetSecondTextEdit.Text = da(CallerVerifier.GetString2(-1144489292))
+                        TextEdit1.Text = da(CallerVerifier.GetString2(-1144489344))
+                        ThirdTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
+                        TextEdit5.Text = da(CallerVerifier.GetString2(-1142104741))
+                        PrimaryTextEdit.Text = da(CallerVerifier.GetString2(-1144489285))
+                        SecondTextEdit.Text = da(CallerVerifier.GetString2(-1144489292))
                     End If
                     da.Close()
                     da = Nothing
@@ -380,30 +380,30 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub ConfigureGridColumns()
         Try
             ' set fixed column
-            GetMainGridView.Columns("MANF_NUM").Fixed = FixedStyle.Left
-            GetMainGridView.Columns("MANF_NUM").Visible = False
+            _mainGridView.Columns("MANF_NUM").Fixed = FixedStyle.Left
+            _mainGridView.Columns("MANF_NUM").Visible = False
 
             ' set default col widths to fit screen correctly, as gridlayout can be user modified
-            GetMainGridView.Columns("SERIAL_NUM").Width = 120
-            GetMainGridView.Columns("PARENT_ASN").Width = 150
-            GetMainGridView.Columns("SERIAL_NUM_MANF").Width = 50
-            GetMainGridView.Columns("MANF_SOURCE_END_DATE").Width = 50
-            GetMainGridView.Columns("QTY_PER").Width = 100
-            GetMainGridView.Columns("MANF_CUST_NUM_SOURCE").Width = 50
-            GetMainGridView.Columns("DELIVERY_ID").Width = 60
-            GetMainGridView.Columns("FORMULA").Width = 60
-            GetMainGridView.Columns("SOURCE_END_DATE").Width = 80
-            GetMainGridView.Columns("TRANS_NUM").Width = 70
-            GetMainGridView.Columns("QTY_UNIT").Width = 100
-            GetSecondGridView.Columns("MANF_NUM").Fixed = FixedStyle.Left
-            GetSecondGridView.Columns("MANF_NUM").Visible = False
+            _mainGridView.Columns("SERIAL_NUM").Width = 120
+            _mainGridView.Columns("PARENT_ASN").Width = 150
+            _mainGridView.Columns("SERIAL_NUM_MANF").Width = 50
+            _mainGridView.Columns("MANF_SOURCE_END_DATE").Width = 50
+            _mainGridView.Columns("QTY_PER").Width = 100
+            _mainGridView.Columns("MANF_CUST_NUM_SOURCE").Width = 50
+            _mainGridView.Columns("DELIVERY_ID").Width = 60
+            _mainGridView.Columns("FORMULA").Width = 60
+            _mainGridView.Columns("SOURCE_END_DATE").Width = 80
+            _mainGridView.Columns("TRANS_NUM").Width = 70
+            _mainGridView.Columns("QTY_UNIT").Width = 100
+            _historyGridView.Columns("MANF_NUM").Fixed = FixedStyle.Left
+            _historyGridView.Columns("MANF_NUM").Visible = False
 
-            GetSecondGridView.Columns("ENTITY_NUM_MANF_OP").Width = 200
+            _historyGridView.Columns("ENTITY_NUM_MANF_OP").Width = 200
 
             ' bold column headers
-            GridHelper.MakeColumnHeaderBold(GetMainGridView, "SERIAL_NUM")
-            GridHelper.MakeColumnHeaderBold(GetMainGridView, "PARENT_ASN")
-            GridHelper.MakeColumnHeaderBold(GetSecondGridView, "ENTITY_NUM_MANF_OP")
+            GridHelper.MakeColumnHeaderBold(_mainGridView, "SERIAL_NUM")
+            GridHelper.MakeColumnHeaderBold(_mainGridView, "PARENT_ASN")
+            GridHelper.MakeColumnHeaderBold(_historyGridView, "ENTITY_NUM_MANF_OP")
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error setting column properties. " + ex.Message.ToString, 10000)
@@ -419,25 +419,25 @@ Partial Public NotInheritable Class DataEntryForm2
             ' by client_name.
             LookUpRepository1.Tag = "SELECT client_num CODE, client_name FROM CLIENT_BASE WHERE " & DataAccess.FormatLabelText("CLIENT_CLASS", "0", False) & " > 0 ORDER BY 2 ASC"
             GridHelper.BindRepositoryLookUpFromFile(LookUpRepository1, CStr(LookUpRepository1.Tag), "MANF_NUM", "ENTITY_NUM", "QUALIFIED_SUPPLIER", False, 14)
-            GetMainGrid.RepositoryItems.Add(LookUpRepository1)
-            GetMainGridView.Columns("QTY_PER").ColumnEdit = LookUpRepository1
+            _mainGrid.RepositoryItems.Add(LookUpRepository1)
+            _mainGridView.Columns("QTY_PER").ColumnEdit = LookUpRepository1
             ' ORDER BY 1 sorts by UNIT_NAME. The same query feeds a separate repository item for
             ' each column.
             LookUpRepository2.Tag = "SELECT [UNIT_NAME] CODE, [UNIT_NAME] FROM com_op_unit WHERE " & DataAccess.FormatLabelText("UNIT_CLASS", "0", False) & " > 0 ORDER BY 1 ASC"
             GridHelper.BindRepositoryLookUpFromFile(LookUpRepository2, CStr(LookUpRepository2.Tag), "MANF_NUM", "UNIT_NAME", "ENV_QTY_UNIT", False, 14)
-            GetMainGrid.RepositoryItems.Add(LookUpRepository2)
-            GetMainGridView.Columns("MANF_CUST_NUM_SOURCE").ColumnEdit = LookUpRepository2
+            _mainGrid.RepositoryItems.Add(LookUpRepository2)
+            _mainGridView.Columns("MANF_CUST_NUM_SOURCE").ColumnEdit = LookUpRepository2
 
             LookUpRepository3.Tag = "SELECT [UNIT_NAME] CODE, [UNIT_NAME] FROM com_op_unit WHERE " & DataAccess.FormatLabelText("UNIT_CLASS", "0", False) & " > 0 ORDER BY 1 ASC"
             GridHelper.BindRepositoryLookUpFromFile(LookUpRepository3, CStr(LookUpRepository3.Tag), "MANF_NUM", "UNIT_NAME", "ENV_QTY_UNIT", False, 14)
-            GetMainGrid.RepositoryItems.Add(LookUpRepository3)
-            GetMainGridView.Columns("MANF_SOURCE_END_DATE").ColumnEdit = LookUpRepository3
+            _mainGrid.RepositoryItems.Add(LookUpRepository3)
+            _mainGridView.Columns("MANF_SOURCE_END_DATE").ColumnEdit = LookUpRepository3
 
             ' The query text is kept in Tag and read back when binding, as for the other lookups.
             _footerLookup.Tag = "SELECT [ENTITY_NUM_DESC] CODE, [ENTITY_NUM_DESC] FROM asn_detail WHERE " & DataAccess.FormatLabelText("ent_class", String.Empty, False) & CallerVerifier.GetString2(-1142104402)
             GridHelper.BindRepositoryLookUpFromFile(_footerLookup, CStr(_footerLookup.Tag), "MANF_NUM", "MANF_OPER", String.Empty, False, 14)
-            GetSecondGrid.RepositoryItems.Add(_footerLookup)
-            GetSecondGridView.Columns("ENTITY_NUM_MANF_OP").ColumnEdit = _footerLookup
+            _historyGrid.RepositoryItems.Add(_footerLookup)
+            _historyGridView.Columns("ENTITY_NUM_MANF_OP").ColumnEdit = _footerLookup
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error formatting columns. " + ex.Message.ToString, 10000)
         End Try
@@ -459,10 +459,10 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' Captions are reset to their plain translated text first. When show history is off,
             ' counts from a previously shown record are not left on the bar items.
-            GetBarButtonItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769))
-            GetBarButtonItem2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230))
-            GetBarButtonItem8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181))
-            GetPrimaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130))
+            BarButtonItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769))
+            BarButtonItem2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230))
+            BarButtonItem8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181))
+            PrimaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130))
             bv_ctl_smartview.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144332885))
             hm_ctl_homesource.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
             ' This value is set on every call, whether or not history is shown.
@@ -472,18 +472,18 @@ Partial Public NotInheritable Class DataEntryForm2
 
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_DETAIL WHERE ASN_DETAIL.ASN_NUM = " & _recordId.ToString & ""
                 Dim intTemp As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
-                GetBarButtonItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
+                BarButtonItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
                 intTemp = ReportExporter.CountRecords(_recordId)
-                GetBarButtonItem2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
+                BarButtonItem2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
                 ' check if the form toggle is on doc edit
-                If TabControl.SelectedTabPage Is GetXtraTabPage2 Then
+                If _mainTabs.SelectedTabPage Is XtraTabPage2 Then
                     ReloadAllWithSplash()
                 End If
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_TEXT WHERE ASN_TEXT.ASN_NUM = " & _recordId.ToString & CallerVerifier.GetString2(-1142054600)
                 intTemp = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
-                GetBarButtonItem8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
+                BarButtonItem8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_TEXT WHERE ASN_TEXT.ASN_NUM = " & _recordId.ToString & ""
-                GetPrimaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
+                PrimaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_REF_DOCS WHERE ASN_REF_DOCS.ASN_NUM = " & _recordId.ToString & ""
                 bv_ctl_smartview.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144332885)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_CHART WHERE ASN_CHART.ASN_NUM = " & _recordId.ToString & ""

@@ -24,43 +24,43 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub ResetInputs()
         Try
             TextBox4.Text = String.Empty
-            GetTextEdit4.Text = String.Empty
+            TextEdit4.Text = String.Empty
             UserNameText.Text = FormLauncher.UserLabel
             EntryDateEdit.Text = String.Empty
             TextField1.Text = String.Empty
             TextField2.Text = String.Empty
-            GetTextEdit5.Text = String.Empty
+            TextEdit5.Text = String.Empty
             TextField3.Text = String.Empty
-            GetTextEdit1.Text = String.Empty
-            GetPrimaryTextEdit.EditValue = String.Empty
+            TextEdit1.Text = String.Empty
+            PrimaryTextEdit.EditValue = String.Empty
             TextBox6.Text = String.Empty
             TextBox9.Text = String.Empty
             TextField4.Text = String.Empty
             TextBox7.Text = String.Empty
             TextBox10.Text = String.Empty
             TextBox11.Text = String.Empty
-            GetTextEdit3.Text = String.Empty
+            TextEdit3.Text = String.Empty
             TextField5.Text = String.Empty
-            GetTextEdit2.Text = String.Empty
+            TextEdit2.Text = String.Empty
             MemoBox.Text = String.Empty
             TextField6.Text = String.Empty
             TextField7.Text = String.Empty
-            GetLookUpEdit1.EditValue = DBNull.Value
+            LookUpEdit01.EditValue = DBNull.Value
             LookUpBox.EditValue = DBNull.Value
-            GetLookUpEdit2.EditValue = DBNull.Value
-            GetLookUpEdit4.EditValue = DBNull.Value
-            GetLookUpEdit5.EditValue = DBNull.Value
-            GetLookUpEdit3.EditValue = DBNull.Value
-            GetLookUpEdit6.EditValue = DBNull.Value
+            LookUpEdit02.EditValue = DBNull.Value
+            LookUpEdit4.EditValue = DBNull.Value
+            LookUpEdit5.EditValue = DBNull.Value
+            LookUpEdit03.EditValue = DBNull.Value
+            LookUpEdit6.EditValue = DBNull.Value
             LookUpField1.EditValue = DBNull.Value
-            GetLookUpEdit7.EditValue = DBNull.Value
+            LookUpEdit7.EditValue = DBNull.Value
             LookUpField2.EditValue = DBNull.Value
             LookUpField3.EditValue = DBNull.Value
             LookUpField4.EditValue = DBNull.Value
             ValueEdit1.EditValue = DBNull.Value
-            GetTextEdit6.EditValue = 0.0
+            TextEdit6.EditValue = 0.0
             TextField8.Text = String.Empty
-            GetPrimaryCheckBox.Checked = False
+            PrimaryCheckBox.Checked = False
             SecondCheckBox.Checked = False
             LookUpField5.EditValue = DBNull.Value
             TextField9.Text = String.Empty
@@ -78,23 +78,23 @@ Partial Public NotInheritable Class DataEntryForm2
             ' The blanked form counts as unchanged. The grids are unbound after this flag is
             ' cleared.
             _isDirty = False
-            GetMainGrid.DataSource = Nothing
-            GetSecondGrid.DataSource = Nothing
+            _mainGrid.DataSource = Nothing
+            _historyGrid.DataSource = Nothing
             RefreshData(False)
         Catch
         End Try
     End Sub
     ''' <summary>
-    ''' Has no Try, so errors reach the caller. GetThirdTextEdit and GetSecondTextEdit are cleared
+    ''' Has no Try, so errors reach the caller. ThirdTextEdit and SecondTextEdit are cleared
     ''' only here, not in ResetInputs.
     ''' </summary>
     Private Sub ClearSearchFields()
         TextField3.Text = String.Empty
-        GetTextEdit1.Text = String.Empty
-        GetThirdTextEdit.Text = String.Empty
-        GetTextEdit5.Text = String.Empty
-        GetPrimaryTextEdit.Text = String.Empty
-        GetSecondTextEdit.Text = String.Empty
+        TextEdit1.Text = String.Empty
+        ThirdTextEdit.Text = String.Empty
+        TextEdit5.Text = String.Empty
+        PrimaryTextEdit.Text = String.Empty
+        SecondTextEdit.Text = String.Empty
     End Sub
     ''' <summary>
     ''' Does nothing unless ForceSync is set, so a normal open keeps whatever the fields hold.
@@ -103,8 +103,8 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             If ForceSync Then
                 EntryDateEdit.Text = AppHelper.GetTodayShortDate()
-                GetLookUpEdit7.EditValue = 0
-                GetSecondLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
+                LookUpEdit7.EditValue = 0
+                _secondLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
                 ' A missing settings value comes back as an empty string, which is then passed on
                 ' as the lookup value.
                 GridHelper.SetLookUpEditValue(LookUpField6, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
@@ -124,16 +124,16 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             LookUpBox.Tag = CallerVerifier.GetString2(-1144910145) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144910256), String.Empty, False) & CallerVerifier.GetString2(-1144910297)
             GridHelper.BindLookUpFromFile(LookUpBox, CStr(LookUpBox.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118279), String.Empty, False, 12)
-            GetLookUpEdit2.Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit2, CStr(GetLookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
-            GetLookUpEdit1.Tag = CallerVerifier.GetString2(-1142120051) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143647265), String.Empty, False) & CallerVerifier.GetString2(-1142120136)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit1, CStr(GetLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144329715), String.Empty, False, 12)
-            GetLookUpEdit4.Tag = CallerVerifier.GetString2(-1142120169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664605), String.Empty, False) & CallerVerifier.GetString2(-1142119788)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit4, CStr(GetLookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142119853), String.Empty, False, 12)
-            GetLookUpEdit5.Tag = CallerVerifier.GetString2(-1143634818) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664209), String.Empty, False) & CallerVerifier.GetString2(-1143634941)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit5, CStr(GetLookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144265982), String.Empty, False, 12)
-            GetLookUpEdit3.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit3, CStr(GetLookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
+            LookUpEdit02.Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
+            GridHelper.BindLookUpFromFile(LookUpEdit02, CStr(LookUpEdit02.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
+            LookUpEdit01.Tag = CallerVerifier.GetString2(-1142120051) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143647265), String.Empty, False) & CallerVerifier.GetString2(-1142120136)
+            GridHelper.BindLookUpFromFile(LookUpEdit01, CStr(LookUpEdit01.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144329715), String.Empty, False, 12)
+            LookUpEdit4.Tag = CallerVerifier.GetString2(-1142120169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664605), String.Empty, False) & CallerVerifier.GetString2(-1142119788)
+            GridHelper.BindLookUpFromFile(LookUpEdit4, CStr(LookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142119853), String.Empty, False, 12)
+            LookUpEdit5.Tag = CallerVerifier.GetString2(-1143634818) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664209), String.Empty, False) & CallerVerifier.GetString2(-1143634941)
+            GridHelper.BindLookUpFromFile(LookUpEdit5, CStr(LookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144265982), String.Empty, False, 12)
+            LookUpEdit03.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
+            GridHelper.BindLookUpFromFile(LookUpEdit03, CStr(LookUpEdit03.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
             LookUpField1.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
             GridHelper.BindLookUpFromFile(LookUpField1, CStr(LookUpField1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
             ' LookUpField1 to LookUpField4 get identical query and binding arguments, so they list
@@ -144,14 +144,14 @@ Partial Public NotInheritable Class DataEntryForm2
             GridHelper.BindLookUpFromFile(LookUpField3, CStr(LookUpField3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
             LookUpField4.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
             GridHelper.BindLookUpFromFile(LookUpField4, CStr(LookUpField4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
-            GetLookUpEdit6.Tag = CallerVerifier.GetString2(-1142121953) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit6, CStr(GetLookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 12)
-            GetLookUpEdit7.Tag = CallerVerifier.GetString2(-1143842369)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit7, CStr(GetLookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            LookUpEdit6.Tag = CallerVerifier.GetString2(-1142121953) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
+            GridHelper.BindLookUpFromFile(LookUpEdit6, CStr(LookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 12)
+            LookUpEdit7.Tag = CallerVerifier.GetString2(-1143842369)
+            GridHelper.BindLookUpFromFile(LookUpEdit7, CStr(LookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
             ' Parts of this text pass through Translate, so the query changes with the interface
             ' language.
-            GetSecondLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
-            GridHelper.BindLookUpFromFile(GetSecondLookUp, CStr(GetSecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            _secondLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
+            GridHelper.BindLookUpFromFile(_secondLookUp, CStr(_secondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
             LookUpField5.Tag = CallerVerifier.GetString2(-1142054335) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144894249), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
             GridHelper.BindLookUpFromFile(LookUpField5, CStr(LookUpField5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             LookUpField6.Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
@@ -206,12 +206,12 @@ Partial Public NotInheritable Class DataEntryForm2
             If DataImportHelper.IsSyncRunning() Or WinScpTransfer.DefaultSettings.AccessMode = 2 Then
                 Button1.Enabled = False
                 Button2.Enabled = False
-                GetSimpleButton4.Enabled = False
-                GetNinthButton.Enabled = False
+                SimpleButton4.Enabled = False
+                _ninthButton.Enabled = False
                 ActionButton1.Enabled = False
                 ActionButton2.Enabled = False
-                GetSimpleButton2.Enabled = False
-                GetSimpleButton3.Enabled = False
+                SimpleButton2.Enabled = False
+                SimpleButton3.Enabled = False
                 ActionButton3.Enabled = False
             End If
         Catch
@@ -228,23 +228,23 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             Dim i As Integer
             Dim j As Integer
-            Dim rowCount As Integer = GetMainGridView.DataRowCount
+            Dim rowCount As Integer = _mainGridView.DataRowCount
             Dim seekArgumentsSelector As Integer = rowCount - 1
             For i = 0 To seekArgumentsSelector
-                _currentRow = GetMainGridView.GetDataRow(i)
+                _currentRow = _mainGridView.GetDataRow(i)
                 ' While ForceSync is set, unchanged rows pass this test too, so every row takes
                 ' the first branch below.
                 If _currentRow.RowState <> DataRowState.Unchanged Or ForceSync Then
                     If _currentRow.RowState = DataRowState.Added Or ForceSync Then
-                        GridHelper.GetRowValuesByFields(GetMainGridView, i, MainFieldList, MainValueBuffer)
-                        SaveParameters.Add(GridHelper.BuildUpdateScript(GetMainGridView, TableName, MainKeyFieldName, MainTableDescriptor, MainFieldList, MainValueBuffer, MainParameterNames, MainTypeNames, False))
+                        GridHelper.GetRowValuesByFields(_mainGridView, i, MainFieldList, MainValueBuffer)
+                        SaveParameters.Add(GridHelper.BuildUpdateScript(_mainGridView, TableName, MainKeyFieldName, MainTableDescriptor, MainFieldList, MainValueBuffer, MainParameterNames, MainTypeNames, False))
                     ElseIf _currentRow.RowState = DataRowState.Modified And Not ForceSync Then
                         ' CInt on the key cell throws if the key is empty or null. The Catch then
                         ' ends the loop quietly, leaving SaveParameters with only the statements
                         ' built so far.
-                        DataAccess2.FillListFromReader(MainUpdateKeys, ParentTableName, MainFieldList, MainKeyFieldName, CInt(GetMainGridView.GetRowCellValue(i, GetMainGridView.Columns.ColumnByFieldName(MainKeyFieldName))), String.Empty, 10)
-                        GridHelper.GetRowValuesByFields(GetMainGridView, i, MainFieldList, MainValueBuffer)
-                        SaveParameters.Add(GridHelper.BuildInsertScript(GetMainGridView, TableName, MainKeyFieldName, CInt(GetMainGridView.GetRowCellValue(i, GetMainGridView.Columns.ColumnByFieldName(MainKeyFieldName))), MainTableDescriptor, MainFieldList, MainUpdateKeys, MainValueBuffer, False))
+                        DataAccess2.FillListFromReader(MainUpdateKeys, ParentTableName, MainFieldList, MainKeyFieldName, CInt(_mainGridView.GetRowCellValue(i, _mainGridView.Columns.ColumnByFieldName(MainKeyFieldName))), String.Empty, 10)
+                        GridHelper.GetRowValuesByFields(_mainGridView, i, MainFieldList, MainValueBuffer)
+                        SaveParameters.Add(GridHelper.BuildInsertScript(_mainGridView, TableName, MainKeyFieldName, CInt(_mainGridView.GetRowCellValue(i, _mainGridView.Columns.ColumnByFieldName(MainKeyFieldName))), MainTableDescriptor, MainFieldList, MainUpdateKeys, MainValueBuffer, False))
                     End If
                 End If
             Next
@@ -265,18 +265,18 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             Dim i As Integer
             Dim j As Integer
-            Dim rowCount As Integer = GetSecondGridView.DataRowCount
+            Dim rowCount As Integer = _historyGridView.DataRowCount
             Dim seekArgumentsSelector As Integer = rowCount - 1
             For i = 0 To seekArgumentsSelector
-                _currentRow = GetSecondGridView.GetDataRow(i)
+                _currentRow = _historyGridView.GetDataRow(i)
                 If _currentRow.RowState <> DataRowState.Unchanged Or ForceSync Then
                     If _currentRow.RowState = DataRowState.Added Or ForceSync Then
-                        GridHelper.GetRowValuesByFields(GetSecondGridView, i, ChildFieldList, ChildValueBuffer)
-                        SaveParameters.Add(GridHelper.BuildUpdateScript(GetSecondGridView, ChildTableName, ChildKeyFieldName, ChildTableDescriptor, ChildFieldList, ChildValueBuffer, ChildParameterNames, ChildTypeNames, False))
+                        GridHelper.GetRowValuesByFields(_historyGridView, i, ChildFieldList, ChildValueBuffer)
+                        SaveParameters.Add(GridHelper.BuildUpdateScript(_historyGridView, ChildTableName, ChildKeyFieldName, ChildTableDescriptor, ChildFieldList, ChildValueBuffer, ChildParameterNames, ChildTypeNames, False))
                     ElseIf _currentRow.RowState = DataRowState.Modified And Not ForceSync Then
-                        DataAccess2.FillControlsFromReader(ChildUpdateKeys, ChildKeyColumn, ChildKeyFieldName, CInt(GetSecondGridView.GetRowCellValue(i, GetSecondGridView.Columns.ColumnByFieldName(ChildKeyFieldName))), String.Empty, 10, Nothing)
-                        GridHelper.GetRowValuesByFields(GetSecondGridView, i, ChildFieldList, ChildValueBuffer)
-                        SaveParameters.Add(GridHelper.BuildInsertScript(GetSecondGridView, ChildTableName, ChildKeyFieldName, CInt(GetSecondGridView.GetRowCellValue(i, GetSecondGridView.Columns.ColumnByFieldName(ChildKeyFieldName))), ChildTableDescriptor, ChildFieldList, ChildUpdateKeys, ChildValueBuffer, False))
+                        DataAccess2.FillControlsFromReader(ChildUpdateKeys, ChildKeyColumn, ChildKeyFieldName, CInt(_historyGridView.GetRowCellValue(i, _historyGridView.Columns.ColumnByFieldName(ChildKeyFieldName))), String.Empty, 10, Nothing)
+                        GridHelper.GetRowValuesByFields(_historyGridView, i, ChildFieldList, ChildValueBuffer)
+                        SaveParameters.Add(GridHelper.BuildInsertScript(_historyGridView, ChildTableName, ChildKeyFieldName, CInt(_historyGridView.GetRowCellValue(i, _historyGridView.Columns.ColumnByFieldName(ChildKeyFieldName))), ChildTableDescriptor, ChildFieldList, ChildUpdateKeys, ChildValueBuffer, False))
                     End If
                 End If
             Next
@@ -294,11 +294,11 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' Closing the open editors pushes any half-typed cell value into its row before the
             ' rows are posted.
-            GetSecondGridView.CloseEditor()
-            GetMainGridView.CloseEditor()
+            _historyGridView.CloseEditor()
+            _mainGridView.CloseEditor()
             ' And, not AndAlso, so both views get UpdateCurrentRow even when the main one fails.
             ' SaveRecord runs only if both rows were accepted.
-            If GetMainGridView.UpdateCurrentRow() And GetSecondGridView.UpdateCurrentRow() Then
+            If _mainGridView.UpdateCurrentRow() And _historyGridView.UpdateCurrentRow() Then
                 If SaveRecord() Then
                     ' _isDirty is cleared only on a successful save, so a failed save leaves the
                     ' form marked as changed.

@@ -81,7 +81,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 ' The closing statement carries the description passed through SpellOutDigits and
                 ' EscapeQuotes. Unlike the edit path, it holds no record id, because the id does
                 ' not exist until the batch returns.
-                SaveParameters.Add(CallerVerifier.GetString2(-1141944860) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(DescriptionTextEdit.Text)) & CallerVerifier.GetString2(-1144251402))
+                SaveParameters.Add(CallerVerifier.GetString2(-1141944860) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(_descriptionTextEdit.Text)) & CallerVerifier.GetString2(-1144251402))
 
                 ' A result above zero is the saved record id. Zero or less means the insert
                 ' failed.
@@ -94,22 +94,22 @@ Partial Public NotInheritable Class DataEntryForm2
                     DeletedKeys.Clear()
                     AssignNextCode()
 
-                    If GetMainGridView.GridControl.DataSource IsNot Nothing Then
-                        ResultTable = CType(GetMainGridView.GridControl.DataSource, DataTable)
+                    If _mainGridView.GridControl.DataSource IsNot Nothing Then
+                        ResultTable = CType(_mainGridView.GridControl.DataSource, DataTable)
                         ' AcceptChanges marks the grid rows as unchanged, so later saves do not
                         ' send them again as added, modified or deleted.
                         ResultTable.AcceptChanges()
                     End If
 
-                    If GetSecondGridView.GridControl.DataSource IsNot Nothing Then
-                        ResultTable = CType(GetSecondGridView.GridControl.DataSource, DataTable)
+                    If _historyGridView.GridControl.DataSource IsNot Nothing Then
+                        ResultTable = CType(_historyGridView.GridControl.DataSource, DataTable)
                         ResultTable.AcceptChanges()
                     End If
 
                     ' From here on, saves go through the edit branch against _recordId.
                     ForceSync = False
                     ButtonItem5.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
-                    Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)) & CallerVerifier.GetString2(-1143482520) & GetTextEdit4.Text & CallerVerifier.GetString2(-1144120496) & DescriptionTextEdit.Text
+                    Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)) & CallerVerifier.GetString2(-1143482520) & TextEdit4.Text & CallerVerifier.GetString2(-1144120496) & _descriptionTextEdit.Text
 
                     BuildCountItems()
                     RefreshData(False)
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class DataEntryForm2
                     Return False
                 End If
 
-                If Not IsEditAllowed() Then
+                If Not HasPendingChanges() Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251541)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 BuildChildStatements()
                 ' The edit variant of the closing statement appends _recordId to target the
                 ' existing row.
-                SaveParameters.Add(CallerVerifier.GetString2(-1141944860) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(DescriptionTextEdit.Text)) & CallerVerifier.GetString2(-1144099705) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262))
+                SaveParameters.Add(CallerVerifier.GetString2(-1141944860) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(_descriptionTextEdit.Text)) & CallerVerifier.GetString2(-1144099705) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262))
 
                 ' The update SQL receives the key field names and values along with _recordId.
                 ResultMessage = DataAccess2.BuildUpdateSql(Me, _tableName, _keyField, ParameterList, _controls, _recordId, KeyFieldNames, KeyFieldValues, String.Empty, False, String.Empty)
@@ -152,8 +152,8 @@ Partial Public NotInheritable Class DataEntryForm2
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
 
-                GetMainGrid.Refresh()
-                GetSecondGrid.Refresh()
+                _mainGrid.Refresh()
+                _historyGrid.Refresh()
 
                 Return True
 
@@ -178,18 +178,18 @@ Partial Public NotInheritable Class DataEntryForm2
                 Return False
             End If
 
-            If Not CBool(AppHelper.CheckTextRequired(DescriptionTextEdit, CallerVerifier.GetString2(-1144148153))) Then Return False
+            If Not CBool(AppHelper.CheckTextRequired(_descriptionTextEdit, CallerVerifier.GetString2(-1144148153))) Then Return False
 
-            If Not CBool(AppHelper.CheckTextRequired(GetTextEdit4, CallerVerifier.GetString2(-1144246835))) Then Return False
+            If Not CBool(AppHelper.CheckTextRequired(TextEdit4, CallerVerifier.GetString2(-1144246835))) Then Return False
 
-            If Not IsValidMask(GetTextEdit4.Properties.Mask.EditMask, CStr(GetTextEdit4.EditValue)) Then
+            If Not IsValidMask(TextEdit4.Properties.Mask.EditMask, CStr(TextEdit4.EditValue)) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144250693)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
 
             ' This uses And, not AndAlso, so ValidateLookUpEdit runs even when AccountTextEdit is
             ' empty. Its result only blocks the save when the account text is present.
-            If AccountTextEdit.Text.Length > 0 And Not GridHelper.ValidateLookUpEdit(GetLookUpEdit2, String.Empty, False, False) Then
+            If AccountTextEdit.Text.Length > 0 And Not GridHelper.ValidateLookUpEdit(LookUpEdit02, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142995187)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 Return False
             End If
 
-            If Not GridHelper.ValidateLookUpEdit(GetSecondLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(_secondLookUp, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142994831)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class DataEntryForm2
             Dim emptyMask As String = mask.Replace("L"c, "_"c).Replace("0"c, "_"c)
 
             If emptyMask = value Then
-                GetTextEdit4.EditValue = String.Empty
+                TextEdit4.EditValue = String.Empty
                 Return True
             End If
 
@@ -494,8 +494,8 @@ Partial Public NotInheritable Class DataEntryForm2
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144672996)) Then
                 ' An empty or unreadable lookup value becomes -1 and is passed to the child form
                 ' as text.
-                Dim id As Integer = DataAccess2.ToIntOrDefault(GetLookUpEdit2.EditValue, -1)
-                Dim frm As New RecordListForm9(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144328330)), CStr(id), True, True, True, GetLookUpEdit2)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(LookUpEdit02.EditValue, -1)
+                Dim frm As New RecordListForm9(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144328330)), CStr(id), True, True, True, LookUpEdit02)
                 ' Being owned, the window minimises and closes along with this form.
                 Me.AddOwnedForm(frm)
                 frm.Show()
@@ -507,7 +507,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 
     Private Sub OpenSecondLookup(ByVal sender As Object, ByVal e As System.EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118829)), CallerVerifier.GetString2(-1143647265), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142118906)), GetLookUpEdit1, 350, 600, IIf(IsDBNull(GetLookUpEdit1.EditValue), 0, GetLookUpEdit1.EditValue), Nothing, 36)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118829)), CallerVerifier.GetString2(-1143647265), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142118906)), LookUpEdit01, 350, 600, IIf(IsDBNull(LookUpEdit01.EditValue), 0, LookUpEdit01.EditValue), Nothing, 36)
     End Sub
 
 
@@ -561,8 +561,8 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub OpenOwnedEntryForm(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(GetLookUpEdit3.EditValue, -1)
-                Dim frm As New RecordGridForm17(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143687366)), CStr(id), True, True, True, GetLookUpEdit3, Nothing)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(LookUpEdit03.EditValue, -1)
+                Dim frm As New RecordGridForm17(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143687366)), CStr(id), True, True, True, LookUpEdit03, Nothing)
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -573,12 +573,12 @@ Partial Public NotInheritable Class DataEntryForm2
 
 
     Private Sub OpenCodeLookup(ByVal sender As Object, ByVal e As System.EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118407)), CallerVerifier.GetString2(-1143664605), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143664629)), GetLookUpEdit4, 350, 600, IIf(IsDBNull(GetLookUpEdit4.EditValue), 0, GetLookUpEdit4.EditValue), Nothing, 38)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118407)), CallerVerifier.GetString2(-1143664605), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143664629)), LookUpEdit4, 350, 600, IIf(IsDBNull(LookUpEdit4.EditValue), 0, LookUpEdit4.EditValue), Nothing, 38)
     End Sub
 
 
     Private Sub OpenTypeLookup(ByVal sender As Object, ByVal e As System.EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143633778)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), GetLookUpEdit5, 350, 600, IIf(IsDBNull(GetLookUpEdit5.EditValue), 0, GetLookUpEdit5.EditValue), Nothing, 37)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143633778)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), LookUpEdit5, 350, 600, IIf(IsDBNull(LookUpEdit5.EditValue), 0, LookUpEdit5.EditValue), Nothing, 37)
     End Sub
 
 
@@ -589,7 +589,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 
     Private Sub ShowRecordSummary(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        If _recordId > 0 Then FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142053712)) & DescriptionTextEdit.Text, CallerVerifier.GetString2(-1142053771) & _recordId.ToString())
+        If _recordId > 0 Then FormLauncher.OpenReportViewer2(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142053712)) & _descriptionTextEdit.Text, CallerVerifier.GetString2(-1142053771) & _recordId.ToString())
     End Sub
 
 
@@ -599,8 +599,8 @@ Partial Public NotInheritable Class DataEntryForm2
             ' when construction throws.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144869619)) Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(GetLookUpEdit6.EditValue, -1)
-                Dim frm As New GridEditForm4(CallerVerifier.GetString2(-1144439452), CallerVerifier.GetString2(-1144101327), String.Empty, CStr(id), True, True, True, GetLookUpEdit6, False)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(LookUpEdit6.EditValue, -1)
+                Dim frm As New GridEditForm4(CallerVerifier.GetString2(-1144439452), CallerVerifier.GetString2(-1144101327), String.Empty, CStr(id), True, True, True, LookUpEdit6, False)
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -651,7 +651,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 
     Private Sub ReportControlText(ByVal sender As Object, ByVal e As System.EventArgs)
-        AppHelper.OpenFileWithSplash(GetTextEdit3.Text)
+        AppHelper.OpenFileWithSplash(TextEdit3.Text)
     End Sub
 
 End Class

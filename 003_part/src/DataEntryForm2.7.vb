@@ -43,11 +43,11 @@ Partial Public NotInheritable Class DataEntryForm2
             ' If the value still equals the sentinel, no query returned a later date, and the
             ' different back colour marks the default.
             If _latestDate = CDate(CallerVerifier.GetString2(-1144842496)) Then
-                GetDateEdit2().BackColor = Color.AliceBlue
+                DateEdit2.BackColor = Color.AliceBlue
             Else
-                GetDateEdit2().BackColor = Color.Azure
+                DateEdit2.BackColor = Color.Azure
             End If
-            GetDateEdit2().EditValue = _latestDate
+            DateEdit2.EditValue = _latestDate
         Catch ex As Exception
 
         End Try
@@ -82,11 +82,11 @@ Partial Public NotInheritable Class DataEntryForm2
                 End If
             End If
             If _earliestDate = CDate(CallerVerifier.GetString2(-1144841779)) Then
-                GetDateEdit3().BackColor = Color.AliceBlue
+                DateEdit3.BackColor = Color.AliceBlue
             Else
-                GetDateEdit3().BackColor = Color.Azure
+                DateEdit3.BackColor = Color.Azure
             End If
-            GetDateEdit3().EditValue = _earliestDate
+            DateEdit3.EditValue = _earliestDate
 
         Catch ex As Exception
 
@@ -102,34 +102,34 @@ Partial Public NotInheritable Class DataEntryForm2
             ' allows exactly one run.
             If _isAdmin Then Exit Sub
 
-            GetTextEdit9().EditValue = ReportExporter.CalculateTotal(_recordId, AppHelper.FormatQuotedDate(GetDateEdit3().Text), AppHelper.FormatQuotedDate(GetDateEdit2().Text))
-            GetDifferenceTextEdit().EditValue = ReportExporter.CalculateAbsoluteDifference(_recordId, AppHelper.FormatQuotedDate(GetDateEdit3().Text), AppHelper.FormatQuotedDate(GetDateEdit2().Text))
+            TextEdit9.EditValue = ReportExporter.CalculateTotal(_recordId, AppHelper.FormatQuotedDate(DateEdit3.Text), AppHelper.FormatQuotedDate(DateEdit2.Text))
+            DifferenceTextEdit.EditValue = ReportExporter.CalculateAbsoluteDifference(_recordId, AppHelper.FormatQuotedDate(DateEdit3.Text), AppHelper.FormatQuotedDate(DateEdit2.Text))
             ' This is a late-bound subtraction of editor values, for example 1000 - 250 = 750. If
             ' any step throws, the remaining fields keep their previous values.
-            GetSeventhTextEdit().EditValue = GetTextEdit9().EditValue - GetDifferenceTextEdit().EditValue
+            SeventhTextEdit.EditValue = TextEdit9.EditValue - DifferenceTextEdit.EditValue
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142052727) + _recordId.ToString + CallerVerifier.GetString2(-1141940416) + AppHelper.FormatQuotedDate(GetDateEdit3().Text) + CallerVerifier.GetString2(-1141979069) + AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1141940424)) + CallerVerifier.GetString2(-1141979099) + AppHelper.FormatQuotedDate(GetDateEdit2().Text) + CallerVerifier.GetString2(-1144051193)
-            GetFifthTextEdit().EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142052790) + _recordId.ToString + CallerVerifier.GetString2(-1141940416) + AppHelper.FormatQuotedDate(GetDateEdit3().Text) + CallerVerifier.GetString2(-1141979069) + AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1141940424)) + CallerVerifier.GetString2(-1141979099) + AppHelper.FormatQuotedDate(GetDateEdit2().Text) + CallerVerifier.GetString2(-1144051193)
-            GetFourthTextEdit().EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142052727) + _recordId.ToString + CallerVerifier.GetString2(-1141940416) + AppHelper.FormatQuotedDate(DateEdit3.Text) + CallerVerifier.GetString2(-1141979069) + AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1141940424)) + CallerVerifier.GetString2(-1141979099) + AppHelper.FormatQuotedDate(DateEdit2.Text) + CallerVerifier.GetString2(-1144051193)
+            FifthTextEdit.EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142052790) + _recordId.ToString + CallerVerifier.GetString2(-1141940416) + AppHelper.FormatQuotedDate(DateEdit3.Text) + CallerVerifier.GetString2(-1141979069) + AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1141940424)) + CallerVerifier.GetString2(-1141979099) + AppHelper.FormatQuotedDate(DateEdit2.Text) + CallerVerifier.GetString2(-1144051193)
+            FourthTextEdit.EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
             ' Both queries above use the same earliest-to-latest bounds as the totals. For
             ' example, 400 - 100 = 300.
-            GetSixthTextEdit().EditValue = GetFifthTextEdit().EditValue - GetFourthTextEdit().EditValue
+            SixthTextEdit.EditValue = FifthTextEdit.EditValue - FourthTextEdit.EditValue
 
             ' The grand figure is the sum of both differences. For example, 300 + 750 = 1050.
-            GetTextEdit8().EditValue = GetSixthTextEdit().EditValue + GetSeventhTextEdit().EditValue
+            TextEdit8.EditValue = SixthTextEdit.EditValue + SeventhTextEdit.EditValue
 
-            GetLastDateTextEdit().Text = AppHelper.FormatDateOrEmpty(DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1142052854) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)))
+            LastDateTextEdit.Text = AppHelper.FormatDateOrEmpty(DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1142052854) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)))
             ' These two dates are queried without the date range, unlike the totals above.
-            GetEighthTextEdit().Text = AppHelper.FormatDateOrEmpty(ReportExporter.QueryDate(_recordId, String.Empty, String.Empty))
-            GetTenthTextEdit().Text = AppHelper.FormatDateOrEmpty(ReportExporter.QueryAlternateDate(_recordId, String.Empty, String.Empty))
+            EighthTextEdit.Text = AppHelper.FormatDateOrEmpty(ReportExporter.QueryDate(_recordId, String.Empty, String.Empty))
+            TenthTextEdit.Text = AppHelper.FormatDateOrEmpty(ReportExporter.QueryAlternateDate(_recordId, String.Empty, String.Empty))
         Catch ex As Exception
 
         Finally
             ' This runs even after a failure, so a failed recalculation is not retried until a
             ' caller sets the flag to False again.
             _isAdmin = True
-            GetGroupControl2().Refresh()
+            GroupControl2.Refresh()
         End Try
 
     End Sub
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
         Try
             ' Selecting this page reloads the dates and totals every time.
-            If e.Page Is GetXtraTabPage2() Then
+            If e.Page Is XtraTabPage2 Then
                 ReloadAllWithSplash()
             End If
 
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class DataEntryForm2
         If _recordId > 0 Then
             ' The dates are reloaded first so the preview receives current bounds.
             RefreshDateDisplays(Nothing, Nothing)
-            FormLauncher.ShowDocumentPreview(Me, String.Format(CallerVerifier.GetString2(-1142052356), AppHelper.FormatQuotedDate(GetDateEdit3().Text), AppHelper.FormatQuotedDate(GetDateEdit2().Text), _recordId.ToString), CallerVerifier.GetString2(-1143534029), String.Empty)
+            FormLauncher.ShowDocumentPreview(Me, String.Format(CallerVerifier.GetString2(-1142052356), AppHelper.FormatQuotedDate(DateEdit3.Text), AppHelper.FormatQuotedDate(DateEdit2.Text), _recordId.ToString), CallerVerifier.GetString2(-1143534029), String.Empty)
         End If
 
     End Sub
@@ -217,12 +217,12 @@ Partial Public NotInheritable Class DataEntryForm2
 
                     ' The dates are loaded only when the earliest-date editor is empty. The child
                     ' window receives the editors themselves, not copies of their text.
-                    If GetDateEdit3().Text.Length = 0 Then
+                    If DateEdit3.Text.Length = 0 Then
                         RefreshDateDisplays(Nothing, Nothing)
 
                     End If
 
-                    Dim frm As New ReportParametersForm(CStr(_recordId), GetDateEdit3(), GetDateEdit2(), False)
+                    Dim frm As New ReportParametersForm(CStr(_recordId), DateEdit3, DateEdit2, False)
                     Me.AddOwnedForm(frm)
                     frm.Show()
                 End If
@@ -243,12 +243,12 @@ Partial Public NotInheritable Class DataEntryForm2
             If _recordId > 0 Then
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607798)) Then
-                    If GetDateEdit3().Text.Length = 0 Then
+                    If DateEdit3.Text.Length = 0 Then
                         RefreshDateDisplays(Nothing, Nothing)
 
                     End If
 
-                    Dim frm As New ReportFilterForm(CStr(_recordId), GetDateEdit3(), GetDateEdit2())
+                    Dim frm As New ReportFilterForm(CStr(_recordId), DateEdit3, DateEdit2)
                     Me.AddOwnedForm(frm)
                     frm.Show()
                 End If
@@ -267,11 +267,11 @@ Partial Public NotInheritable Class DataEntryForm2
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143607791)) Then
 
-                    If GetDateEdit3().Text.Length = 0 Then
+                    If DateEdit3.Text.Length = 0 Then
                         RefreshDateDisplays(Nothing, Nothing)
 
                     End If
-                    Dim frm As New ReportParametersForm5(CStr(_recordId), GetDateEdit3(), GetDateEdit2())
+                    Dim frm As New ReportParametersForm5(CStr(_recordId), DateEdit3, DateEdit2)
 
                     Me.AddOwnedForm(frm)
 
@@ -322,10 +322,10 @@ Partial Public NotInheritable Class DataEntryForm2
         End If
     End Sub
     Private Sub AddMasterRow(sender As Object, e As EventArgs)
-        GetMainGridView().AddNewRow()
+        _mainGridView.AddNewRow()
     End Sub
     Private Sub AddDetailRow(sender As Object, e As EventArgs)
-        GetSecondGridView().AddNewRow()
+        _historyGridView.AddNewRow()
     End Sub
     Private Sub CommitMasterRow(sender As Object, e As EventArgs)
         ' A record that has never been saved goes through the full save instead of saving a single
@@ -335,8 +335,8 @@ Partial Public NotInheritable Class DataEntryForm2
         Else
             ' CloseEditor pushes the active cell's value into the row first. UpdateCurrentRow
             ' returns False when row validation fails, and then nothing is saved.
-            GetMainGridView().CloseEditor()
-            If GetMainGridView().UpdateCurrentRow() Then
+            _mainGridView.CloseEditor()
+            If _mainGridView.UpdateCurrentRow() Then
                 Me.SaveMasterData(True)
             End If
         End If
@@ -353,8 +353,8 @@ Partial Public NotInheritable Class DataEntryForm2
                 DataAccess2.ExecuteNonQueryWithProgress(sql, String.Empty, 0, 30)
                 ' The lookup list is refreshed before the new code is assigned, so the value
                 ' exists among its items.
-                GridHelper.RefreshLookUpValue(GetCodeLookUpEdit())
-                GetCodeLookUpEdit().EditValue = _nextCode
+                GridHelper.RefreshLookUpValue(CodeLookUpEdit)
+                CodeLookUpEdit.EditValue = _nextCode
             End If
         Catch ex As Exception
 
@@ -366,7 +366,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' The deleted-key list that the delete handlers fill is passed in here. The reload
             ' steps run only when this returns True.
-            If GridHelper.SaveModifiedGridRows(Me, GetMainGridView(), TableName, ParentTableName, MainKeyFieldName, MainTableDescriptor, MainFieldList, MainValueBuffer, MainDeletedKeys, MainParameterNames, MainTypeNames, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, _mainGridView, TableName, ParentTableName, MainKeyFieldName, MainTableDescriptor, MainFieldList, MainValueBuffer, MainDeletedKeys, MainParameterNames, MainTypeNames, False) Then
                 If reload Then
                     LoadListData()
                     UpdateFilterTag()
@@ -382,8 +382,8 @@ Partial Public NotInheritable Class DataEntryForm2
         If _recordId = 0 Then
             CommitAndSave(Nothing, Nothing)
         Else
-            GetSecondGridView().CloseEditor()
-            If GetSecondGridView().UpdateCurrentRow() Then
+            _historyGridView.CloseEditor()
+            If _historyGridView.UpdateCurrentRow() Then
                 Me.SaveDetailData(True)
             End If
         End If
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Private Sub SaveDetailData(ByVal reload As Boolean)
         Try
-            If GridHelper.SaveModifiedGridRows(Me, GetSecondGridView(), ChildTableName, ChildKeyColumn, ChildKeyFieldName, ChildTableDescriptor, ChildFieldList, ChildValueBuffer, DeletedKeys, ChildParameterNames, ChildTypeNames, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, _historyGridView, ChildTableName, ChildKeyColumn, ChildKeyFieldName, ChildTableDescriptor, ChildFieldList, ChildValueBuffer, DeletedKeys, ChildParameterNames, ChildTypeNames, False) Then
                 If reload Then
                     LoadSummaryData()
                 End If
@@ -408,7 +408,7 @@ Partial Public NotInheritable Class DataEntryForm2
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' Selected keys are collected into the same list that SaveModifiedGridRows
                 ' receives later.
-                GridHelper.CollectAndDeleteSelectedRows(GetMainGridView(), MainDeletedKeys, MainKeyFieldName)
+                GridHelper.CollectAndDeleteSelectedRows(_mainGridView, MainDeletedKeys, MainKeyFieldName)
             End If
 
         Catch ex As Exception
@@ -419,7 +419,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub DeleteDetailRows(ByVal sender As Object, ByVal e As EventArgs)
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(GetSecondGridView(), DeletedKeys, ChildKeyFieldName)
+                GridHelper.CollectAndDeleteSelectedRows(_historyGridView, DeletedKeys, ChildKeyFieldName)
             End If
 
         Catch ex As Exception
@@ -436,7 +436,7 @@ Partial Public NotInheritable Class DataEntryForm2
         ' The Delete key uses the same confirmation as the delete command.
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(GetMainGridView(), MainDeletedKeys, MainKeyFieldName)
+                GridHelper.CollectAndDeleteSelectedRows(_mainGridView, MainDeletedKeys, MainKeyFieldName)
             End If
         End If
     End Sub
@@ -448,7 +448,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub DeleteDetailOnDeleteKey(ByVal sender As Object, ByVal e As KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(GetSecondGridView(), DeletedKeys, ChildKeyFieldName)
+                GridHelper.CollectAndDeleteSelectedRows(_historyGridView, DeletedKeys, ChildKeyFieldName)
             End If
 
 
@@ -501,7 +501,7 @@ Partial Public NotInheritable Class DataEntryForm2
         LoadDetailFields()
     End Sub
     Private Sub ShowDetailTab(ByVal sender As Object, ByVal e As EventArgs)
-        TabControl().SelectedTabPage = GetXtraTabPage4()
+        _mainTabs.SelectedTabPage = XtraTabPage4
     End Sub
     Private Sub MarkDirtyOnChange(ByVal sender As Object, ByVal e As EventArgs)
         _isDirty = True
@@ -513,13 +513,13 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             If e.Cancel Then
 
-                GetErrorProvider().SetError(GetTextEdit4(), TranslationModule.Translate(CallerVerifier.GetString2(-1144196232)))
+                _validationProvider.SetError(TextEdit4, TranslationModule.Translate(CallerVerifier.GetString2(-1144196232)))
                 ' The error icon stays on the editor, but clearing Cancel lets focus leave the
                 ' field.
                 e.Cancel = False
 
             Else
-                GetErrorProvider().SetError(GetTextEdit4(), String.Empty)
+                _validationProvider.SetError(TextEdit4, String.Empty)
 
             End If
         Catch ex As Exception
@@ -547,7 +547,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' A value that equals the mask once its L and 0 characters become underscores is
             ' treated as blank: the editor is cleared and the value is accepted.
             If MaskValue6 = mask_value Then
-                GetTextEdit4().EditValue = String.Empty
+                TextEdit4.EditValue = String.Empty
                 Return True
             End If
             ' The mask is indexed at the same position as the value. A value longer than the mask

@@ -10,43 +10,43 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Function GenerateNextCode() As String
         Try
             Dim position As Integer, lastCode As String
-            Dim mask As String = GetTextEdit4().Properties.Mask.EditMask.ToString.Replace(CallerVerifier.GetString2(-1144032423), String.Empty)
+            Dim mask As String = TextEdit4.Properties.Mask.EditMask.ToString.Replace(CallerVerifier.GetString2(-1144032423), String.Empty)
             Dim numberPart As String
             Dim digitCount As Integer
             If mask.Length = 0 Then
-                If GetTextEdit4().Text.Length > 0 Then
+                If TextEdit4.Text.Length > 0 Then
                     Dim lastNumber As Long = 0
                     Try
                         If DataAccess.IsDirty Then
-                            DataAccess.ControlTypeName = "select isnull(max(right(" & GetTextEdit4().Text & CallerVerifier.GetString2(-1144195852)
+                            DataAccess.ControlTypeName = "select isnull(max(right(" & TextEdit4.Text & CallerVerifier.GetString2(-1144195852)
                             lastCode = DataAccess.QueryStringOnConnection(DataAccess.ControlTypeName, DataAccess.Connection)
                             If lastCode = String.Empty Then
-                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate("No existe serie para el concepto $1"), GetTextEdit4().Text), 10000)
-                                Return GetTextEdit4().Text
+                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate("No existe serie para el concepto $1"), TextEdit4.Text), 10000)
+                                Return TextEdit4.Text
                             End If
-                            numberPart = lastCode.Substring(GetTextEdit4().Text.Length, lastCode.Length - GetTextEdit4().Text.Length)
+                            numberPart = lastCode.Substring(TextEdit4.Text.Length, lastCode.Length - TextEdit4.Text.Length)
                             If Long.TryParse(numberPart, lastNumber) = False Then
                                 GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate("No se puede crear la serie del cheque porque, $1 no es numerico"), numberPart), 10000)
-                                Return GetTextEdit4().Text
+                                Return TextEdit4.Text
                             End If
-                            digitCount = lastCode.Length - GetTextEdit4().Text.Length
-                            lastNumber = Convert.ToInt32(lastCode.Substring(GetTextEdit4().Text.Length, lastCode.Length - GetTextEdit4().Text.Length))
+                            digitCount = lastCode.Length - TextEdit4.Text.Length
+                            lastNumber = Convert.ToInt32(lastCode.Substring(TextEdit4.Text.Length, lastCode.Length - TextEdit4.Text.Length))
                         Else
-                            DataAccess.ControlTypeName = "select isnull(max(right(" & GetTextEdit4().Text & CallerVerifier.GetString2(-1144195852)
+                            DataAccess.ControlTypeName = "select isnull(max(right(" & TextEdit4.Text & CallerVerifier.GetString2(-1144195852)
                             lastCode = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
                             If lastCode = String.Empty Then
-                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate("No existe serie para el concepto $1"), GetTextEdit4().Text), 10000)
-                                Return GetTextEdit4().Text
+                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate("No existe serie para el concepto $1"), TextEdit4.Text), 10000)
+                                Return TextEdit4.Text
                             End If
-                            numberPart = lastCode.Substring(GetTextEdit4().Text.Length, lastCode.Length - GetTextEdit4().Text.Length)
+                            numberPart = lastCode.Substring(TextEdit4.Text.Length, lastCode.Length - TextEdit4.Text.Length)
                             If Long.TryParse(numberPart, lastNumber) = False Then
                                 GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate("No se puede crear la serie del cheque porque, $1 no es numerico"), numberPart), 10000)
-                                Return GetTextEdit4().Text
+                                Return TextEdit4.Text
                             End If
-                            digitCount = lastCode.Length - GetTextEdit4().Text.Length
-                            lastNumber = Convert.ToInt32(lastCode.Substring(GetTextEdit4().Text.Length, lastCode.Length - GetTextEdit4().Text.Length))
+                            digitCount = lastCode.Length - TextEdit4.Text.Length
+                            lastNumber = Convert.ToInt32(lastCode.Substring(TextEdit4.Text.Length, lastCode.Length - TextEdit4.Text.Length))
                         End If
-                        Return GetTextEdit4().Text & (lastNumber + 1).ToString().PadLeft(digitCount, "0"c)
+                        Return TextEdit4.Text & (lastNumber + 1).ToString().PadLeft(digitCount, "0"c)
                     Catch ex As Exception
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Return String.Empty
@@ -70,12 +70,12 @@ Partial Public NotInheritable Class DataEntryForm2
                     End Try
                 End If
             End If
-            Dim text As String = GetTextEdit4().EditValue.ToString
+            Dim text As String = TextEdit4.EditValue.ToString
 
             If text.Length > 0 Then
                 If text.IndexOf("_") = -1 Then
                     XtraMessageBox.Show(TranslationModule.Translate("La formato original del serial del cheque parece eqdMask"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    Return GetTextEdit4().EditValue
+                    Return TextEdit4.EditValue
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142051991) & text.ToString & CallerVerifier.GetString2(-1144195459) & CStr(mask.Length) & CallerVerifier.GetString2(-1142052044)
                 End If
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class DataEntryForm2
             Dim filledCount As Integer = text.Split("_"c).Length - 1
             Dim result As String = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
             If result.Length = 0 And placeholderCount = filledCount Then
-                Return GetTextEdit4().EditValue.ToString
+                Return TextEdit4.EditValue.ToString
             ElseIf result.Length = 0 Then
                 For position = 0 To text.Length - 1
                     If mask.Substring(position, 1) = "0"c And text.Substring(position, 1) = "_"c Then
@@ -108,7 +108,7 @@ Partial Public NotInheritable Class DataEntryForm2
             seriesPart = result.Substring(scanIndex + 1, lastZero - scanIndex)
             If seriesPart = New String("9"c, seriesPart.Length) Then
                 XtraMessageBox.Show(String.Format(TranslationModule.Translate("No hay ningun serial libre con menos de $1 digitos en serie"), seriesPart.Length), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                Return GetTextEdit4().EditValue
+                Return TextEdit4.EditValue
             End If
             Dim nextNumber As Integer = AppHelper.ToInt32Safe(seriesPart)
             nextNumber += 1
@@ -120,22 +120,22 @@ Partial Public NotInheritable Class DataEntryForm2
     End Function
 
     Private Sub RegenerateCode(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetTextEdit4().EditValue = GenerateNextCode()
-        GetErrorProvider().SetError(GetTextEdit4(), String.Empty)
+        TextEdit4.EditValue = GenerateNextCode()
+        _validationProvider.SetError(TextEdit4, String.Empty)
     End Sub
 
     Private Sub CheckDuplicateName()
         Try
 
-            If GetPicture().ToolTip = String.Empty And GetNameTextEdit().Text.Length > 0 Then
-                Dim duplicateCount As Integer = DataAccess2.ExecuteScalarInt("select count(serialnumber) as exist from SetqueCheck where SerialNumber='" & GetNameTextEdit().Text.Replace("'", "''") & "'")
+            If _logoPicture.ToolTip = String.Empty And _nameTextEdit.Text.Length > 0 Then
+                Dim duplicateCount As Integer = DataAccess2.ExecuteScalarInt("select count(serialnumber) as exist from SetqueCheck where SerialNumber='" & _nameTextEdit.Text.Replace("'", "''") & "'")
                 If Not ForceSync Then
-                    Dim otherCount As Integer = DataAccess2.ExecuteScalarInt("select count(serialnumber) as exist from SetqueCheck where SerialNumber='" & GetNameTextEdit().Text.Replace("'", "''") & "' and sqo_code<>" & _recordId.ToString)
+                    Dim otherCount As Integer = DataAccess2.ExecuteScalarInt("select count(serialnumber) as exist from SetqueCheck where SerialNumber='" & _nameTextEdit.Text.Replace("'", "''") & "' and sqo_code<>" & _recordId.ToString)
                     If otherCount = 1 Then Return
                 End If
                 If duplicateCount > 0 Then
-                    If XtraMessageBox.Show(String.Format(TranslationModule.Translate("La serie $1 ya eqd usada para el número de fecha no. $2 Desea consultarlo?. "), duplicateCount, GetNameTextEdit().Text), TranslationModule.Translate("Error"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-                        Dim code As String = DataAccess2.ConcatenateColumn("select sqo_code from SetqueCheck where SerialNumber='" & GetNameTextEdit().Text.Replace("'", "''") & "'", CallerVerifier.GetString2(-1144066343), False)
+                    If XtraMessageBox.Show(String.Format(TranslationModule.Translate("La serie $1 ya eqd usada para el número de fecha no. $2 Desea consultarlo?. "), duplicateCount, _nameTextEdit.Text), TranslationModule.Translate("Error"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+                        Dim code As String = DataAccess2.ConcatenateColumn("select sqo_code from SetqueCheck where SerialNumber='" & _nameTextEdit.Text.Replace("'", "''") & "'", CallerVerifier.GetString2(-1144066343), False)
                         FormLauncher.OpenReportPreview(Me, String.Empty, "Venta", "&CodOper1=" & code & "&send=Buscar")
                     End If
                 End If
@@ -145,19 +145,19 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub TrimNameAndValidate(sender As Object, e As EventArgs)
-        GetNameTextEdit().Text = GetNameTextEdit().Text.Trim
+        _nameTextEdit.Text = _nameTextEdit.Text.Trim
         UpdateNameStatusIcon()
         CheckDuplicateName()
     End Sub
 
     Private Sub UpdateNameStatusIcon()
         Try
-            If AppHelper.IsValidTaxNumber(GetNameTextEdit().Text) Then
-                GetPicture().Image = ImageResources.GetBitmap1113()
-                GetPicture().ToolTip = String.Empty
+            If AppHelper.IsValidTaxNumber(_nameTextEdit.Text) Then
+                _logoPicture.Image = ImageResources.GetBitmap1113()
+                _logoPicture.ToolTip = String.Empty
             Else
-                GetPicture().Image = ImageResources.GetBitmap0142()
-                GetPicture().ToolTip = TranslationModule.Translate("El serial no es correcto")
+                _logoPicture.Image = ImageResources.GetBitmap0142()
+                _logoPicture.ToolTip = TranslationModule.Translate("El serial no es correcto")
             End If
         Catch
         End Try
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub OpenRowDetailDialog(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144905934)) Then
-                Dim rowId As Integer = DataAccess2.ToIntOrDefault(GetMainGridView().GetRowCellValue(GetMainGridView().FocusedRowHandle, GetMainGridView().Columns(CallerVerifier.GetString2(-1144181384))), -1)
+                Dim rowId As Integer = DataAccess2.ToIntOrDefault(_mainGridView.GetRowCellValue(_mainGridView.FocusedRowHandle, _mainGridView.Columns(CallerVerifier.GetString2(-1144181384))), -1)
                 Dim editorForm As New GridEditorForm19(CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144905980)), CStr(rowId), True, True, True, Nothing, RowLookUpRepository)
                 AddOwnedForm(editorForm)
                 editorForm.Show()
@@ -234,21 +234,21 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Private Sub InitializeNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
         Try
-            If GetMainGridView().DataRowCount = 0 Then
-                Dim reasonColumn As GridColumn = GetMainGridView().Columns(CallerVerifier.GetString2(-1144123753))
-                GetMainGridView().SetRowCellValue(e.RowHandle, reasonColumn, TranslationModule.Translate("Sin motivo asignado"))
+            If _mainGridView.DataRowCount = 0 Then
+                Dim reasonColumn As GridColumn = _mainGridView.Columns(CallerVerifier.GetString2(-1144123753))
+                _mainGridView.SetRowCellValue(e.RowHandle, reasonColumn, TranslationModule.Translate("Sin motivo asignado"))
             End If
-            GetMainGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144098548), "0")
-            GetMainGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144118496), "1")
-            If GridHelper.ValidateLookUpEdit(GetDirectorLookUp(), String.Empty, False, False) Then GetMainGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390225), GetDirectorLookUp().EditValue)
-            If GridHelper.ValidateLookUpEdit(GetCompanyLookUp(), String.Empty, False, False) Then GetMainGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390300), GetCompanyLookUp().EditValue)
+            _mainGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144098548), "0")
+            _mainGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144118496), "1")
+            If GridHelper.ValidateLookUpEdit(DirectorLookUp, String.Empty, False, False) Then _mainGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390225), DirectorLookUp.EditValue)
+            If GridHelper.ValidateLookUpEdit(CompanyLookUp, String.Empty, False, False) Then _mainGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390300), CompanyLookUp.EditValue)
         Catch
         End Try
     End Sub
 
     Private Sub OpenLookupPicker(sender As Object, e As EventArgs)
         Try
-            Dim rowId As Integer = DataAccess2.ToIntOrDefault(GetSecondGridView().GetRowCellValue(GetSecondGridView().FocusedRowHandle, GetSecondGridView().Columns(CallerVerifier.GetString2(-1144484059))), -1)
+            Dim rowId As Integer = DataAccess2.ToIntOrDefault(_historyGridView.GetRowCellValue(_historyGridView.FocusedRowHandle, _historyGridView.Columns(CallerVerifier.GetString2(-1144484059))), -1)
             DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143647656)), CallerVerifier.GetString2(-1143647695), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144228702)), Nothing, 350, 600, CStr(rowId), _footerLookup, 34)
         Catch
         End Try
@@ -290,10 +290,10 @@ Partial Public NotInheritable Class DataEntryForm2
                 If dr.HasRows Then
                     While dr.Read
                         If dr.Item(0).ToString.Trim.Length > 0 Then
-                            parentItem = New DevExpress.XtraBars.BarSubItem(BarManager(), dr.Item(0).ToString.ToUpper())
+                            parentItem = New DevExpress.XtraBars.BarSubItem(_barManager, dr.Item(0).ToString.ToUpper())
                             parentItem.Name = "xlC" & dr.Item(0).ToString.ToUpper
-                            BarManager().Items.Add(parentItem)
-                            GetMenuContainer().ItemLinks.Add(parentItem)
+                            _barManager.Items.Add(parentItem)
+                            MenuContainer.ItemLinks.Add(parentItem)
                             parentItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
                             parentItem.Glyph = ImageResources.BitmapResource079()
                             parentItem.Tag = dr.Item(0).ToString.ToUpper()
@@ -305,13 +305,13 @@ Partial Public NotInheritable Class DataEntryForm2
                 dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                 If dr.HasRows Then
                     While dr.Read
-                        childItem = New DevExpress.XtraBars.BarButtonItem(BarManager(), CallerVerifier.GetString2(-1144194814) & dr.Item(0))
-                        BarManager().Items.Add(childItem)
+                        childItem = New DevExpress.XtraBars.BarButtonItem(_barManager, CallerVerifier.GetString2(-1144194814) & dr.Item(0))
+                        _barManager.Items.Add(childItem)
                         Dim containerItem As BarSubItem
                         If dr.Item(2).ToString.Length = 0 Then
-                            containerItem = GetMenuContainer()
+                            containerItem = MenuContainer
                         Else
-                            containerItem = BarManager().Items("xlC" & dr.Item(2).ToString.ToUpper)
+                            containerItem = _barManager.Items("xlC" & dr.Item(2).ToString.ToUpper)
                         End If
                         containerItem.ItemLinks.Add(childItem)
                         childItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
@@ -327,10 +327,10 @@ Partial Public NotInheritable Class DataEntryForm2
                 If dr.HasRows Then
                     While dr.Read
                         If dr.Item(0).ToString.Trim.Length > 0 Then
-                            parentItem = New DevExpress.XtraBars.BarSubItem(BarManager(), dr.Item(0).ToString.ToUpper())
+                            parentItem = New DevExpress.XtraBars.BarSubItem(_barManager, dr.Item(0).ToString.ToUpper())
                             parentItem.Name = "xlC" & dr.Item(0).ToString.ToUpper
-                            BarManager().Items.Add(parentItem)
-                            GetMenuContainer().ItemLinks.Add(parentItem)
+                            _barManager.Items.Add(parentItem)
+                            MenuContainer.ItemLinks.Add(parentItem)
                             parentItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
                             parentItem.Glyph = ImageResources.BitmapResource079()
                             parentItem.Tag = dr.Item(0).ToString.ToUpper()
@@ -342,13 +342,13 @@ Partial Public NotInheritable Class DataEntryForm2
                 dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If dr.HasRows Then
                     While dr.Read
-                        childItem = New DevExpress.XtraBars.BarButtonItem(BarManager(), CallerVerifier.GetString2(-1144194814) & dr.Item(0))
-                        BarManager().Items.Add(childItem)
+                        childItem = New DevExpress.XtraBars.BarButtonItem(_barManager, CallerVerifier.GetString2(-1144194814) & dr.Item(0))
+                        _barManager.Items.Add(childItem)
                         Dim containerItem As BarSubItem
                         If dr.Item(2).ToString.Length = 0 Then
-                            containerItem = GetMenuContainer()
+                            containerItem = MenuContainer
                         Else
-                            containerItem = BarManager().Items("xlC" & dr.Item(2).ToString.ToUpper)
+                            containerItem = _barManager.Items("xlC" & dr.Item(2).ToString.ToUpper)
                         End If
                         containerItem.ItemLinks.Add(childItem)
                         childItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub OnLoadMenuIfReady(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If _recordId > 0 And AppHelper.HasNoVisibleLinks(GetMenuContainer()) Then
+        If _recordId > 0 And AppHelper.HasNoVisibleLinks(MenuContainer) Then
             LoadMenuTree()
         End If
     End Sub
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ReportExporter.LogAmount(_recordId)
-            GetCountryEdit().EditValue = DataAccess2.ExecuteScalarDecimal("Select country from [O32EMPRES] where empID=" & CStr(_recordId))
+            CountryEdit.EditValue = DataAccess2.ExecuteScalarDecimal("Select country from [O32EMPRES] where empID=" & CStr(_recordId))
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -423,17 +423,17 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub ToggleGlyphAndRefresh(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        If GetToggleItem().Checked Then
-            GetToggleItem().Glyph = ImageResources.GetBitmap0052()
+        If _optionCheckItem.Checked Then
+            _optionCheckItem.Glyph = ImageResources.GetBitmap0052()
         Else
-            GetToggleItem().Glyph = ImageResources.GetBitmap0042()
+            _optionCheckItem.Glyph = ImageResources.GetBitmap0042()
         End If
         UpdateCaptions()
     End Sub
 
     Private Sub ShowAndSyncText(sender As Object, e As EventArgs)
         AppHost.AppHost.GetMainForm().Show()
-        ServiceRegistry.GetSlot40().GetSearchTextBox().Text = sourceTextEdit.Text
+        ServiceRegistry.GetSlot40().GetSearchTextBox().Text = _sourceTextEdit.Text
     End Sub
 
 End Class

@@ -110,10 +110,10 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub OpenSelectedRowDialog(sender As Object, e As EventArgs)
         Try
             ' A DBNull cell gets an alert instead. CStr on DBNull would throw in the Else branch.
-            If GetMainGridView.GetRowCellValue(GetMainGridView.FocusedRowHandle, GetMainGridView.Columns(CallerVerifier.GetString2(-1144117424))) Is DBNull.Value Then
+            If _mainGridView.GetRowCellValue(_mainGridView.FocusedRowHandle, _mainGridView.Columns(CallerVerifier.GetString2(-1144117424))) Is DBNull.Value Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142116308)), 10000)
             Else
-                Dim newf As New DialerForm(CStr(GetMainGridView.GetRowCellValue(GetMainGridView.FocusedRowHandle, GetMainGridView.Columns(CallerVerifier.GetString2(-1144117424)))))
+                Dim newf As New DialerForm(CStr(_mainGridView.GetRowCellValue(_mainGridView.FocusedRowHandle, _mainGridView.Columns(CallerVerifier.GetString2(-1144117424)))))
                 Me.AddOwnedForm(newf)
                 newf.ShowDialog()
             End If
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class DataEntryForm2
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Show(Me) is non-modal, so Finally closes the wait form as soon as the window is
             ' displayed.
-            Dim fr As New CodeEntryForm2(2, CodeTextEdit.Text)
+            Dim fr As New CodeEntryForm2(2, _codeTextEdit.Text)
             fr.Show(Me)
         Catch ex As Exception
         Finally
@@ -298,9 +298,9 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' Both tests must pass or nothing changes. Tag has to hold a boxed Integer, and the
             ' active cell editor has to be a TextEdit so its Properties can be cast.
-            If TypeOf GetMainGridView.FocusedColumn.Tag Is Integer AndAlso TypeOf GetMainGridView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
-                Dim properties As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit = CType(GetMainGridView.ActiveEditor, DevExpress.XtraEditors.TextEdit).Properties
-                Dim column As DevExpress.XtraGrid.Columns.GridColumn = GetMainGridView.FocusedColumn
+            If TypeOf _mainGridView.FocusedColumn.Tag Is Integer AndAlso TypeOf _mainGridView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
+                Dim properties As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit = CType(_mainGridView.ActiveEditor, DevExpress.XtraEditors.TextEdit).Properties
+                Dim column As DevExpress.XtraGrid.Columns.GridColumn = _mainGridView.FocusedColumn
                 Dim args As Object() = {column.Tag}
                 Dim copyBack As Boolean() = {True}
                 ' Calls the Math member named by the decoded string through late binding, with the
@@ -320,10 +320,10 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub ExportIfNotEmpty(sender As Object, e As EventArgs)
         Try
             ' An empty code shows an alert instead of calling ShowDetailForm.
-            If AppHelper.IsNullOrEmptyValue(CodeTextEdit.Text) Then
+            If AppHelper.IsNullOrEmptyValue(_codeTextEdit.Text) Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142126131), 10000)
             Else
-                DataImporter.ShowDetailForm(CallerVerifier.GetString2(-1144099316), CodeTextEdit.Text)
+                DataImporter.ShowDetailForm(CallerVerifier.GetString2(-1144099316), _codeTextEdit.Text)
             End If
         Catch ex As Exception
         End Try
