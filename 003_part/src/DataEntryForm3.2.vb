@@ -15,7 +15,7 @@ Partial Public NotInheritable Class DataEntryForm3
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143512307)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            If IsDate(dateEdit.EditValue) = False Then
+            If IsDate(DateTimePicker1_4.EditValue) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251103)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class DataEntryForm3
                 Exit Sub
             End If
             GridHelper.BindNoteColumn(HistoryGrid, HistoryView, False)
-            logTabPage.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
+            HistoryTab.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
             Dim xcmd = String.Empty, xcmd2 = String.Empty, xcmd3 = String.Empty, rowno = String.Empty
             If DataAccess.IsDirty = True Then
                 If autoCodeCheck.Checked = True Then
@@ -80,11 +80,11 @@ Partial Public NotInheritable Class DataEntryForm3
                 Dim am As Integer
                 Try
                     If ItemsView.DataRowCount > 0 Then
-                        ProgressBarControl1.Properties.Step = 1
-                        ProgressBarControl1.Properties.PercentView = False
-                        ProgressBarControl1.Properties.Maximum = ItemsView.DataRowCount
-                        ProgressBarControl1.Properties.Minimum = 0
-                        ProgressBarControl1.EditValue = 0
+                        ProgressBar1.Properties.Step = 1
+                        ProgressBar1.Properties.PercentView = False
+                        ProgressBar1.Properties.Maximum = ItemsView.DataRowCount
+                        ProgressBar1.Properties.Minimum = 0
+                        ProgressBar1.EditValue = 0
                         Try
                             For i As Integer = 0 To ItemsView.DataRowCount - 1
                                 rowno = (i + 1).ToString & TranslationModule.Translate(CallerVerifier.GetString2(-1143120909))
@@ -106,8 +106,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                             _splitParts(z) = _splitParts(z).Trim()
                                         Next
                                     End If
-                                    ProgressBarControl1.PerformStep()
-                                    ProgressBarControl1.Update()
+                                    ProgressBar1.PerformStep()
+                                    ProgressBar1.Update()
                                     currentValueBox.Text = _splitParts(0)
                                     Refresh()
                                     xcmd = CallerVerifier.GetString2(-1143511310)
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class DataEntryForm3
                                     If SearchBox.EditValue > 0 Then
                                         xcmd = xcmd & CallerVerifier.GetString2(-1143511124)
                                     End If
-                                    xcmd2 = warehouseLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144016215)
+                                    xcmd2 = warehouseLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144016215)
                                     If autoCodeCheck.Checked = True Then
                                         lastCode = lastCode + 1
                                         xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & lastCode.ToString.PadLeft(CInt(codeDigitsEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
@@ -162,63 +162,63 @@ Partial Public NotInheritable Class DataEntryForm3
                                             sqltran.Rollback()
                                             Exit For
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(codeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144246835)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(codeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144246835)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If descriptionColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(descriptionColumnEdit.EditValue - 1), 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(descriptionColumnEdit.EditValue - 1), 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(_splitParts(descriptionColumnEdit.EditValue - 1)), 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(descriptionColumnEdit.EditValue - 1), 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(_splitParts(descriptionColumnEdit.EditValue - 1)), 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
-                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
-                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                     End If
                                     If categoryColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(categoryColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(categoryColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(categoryColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If categoryBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If barcodeColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(barcodeColumnEdit.EditValue - 1), 12, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(barcodeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(barcodeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If barcodeBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If emailColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(emailColumnEdit.EditValue - 1), 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(emailColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(emailColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If EmailBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If brandColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(brandColumnEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(brandColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(brandColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If brandBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If unitColumnEdit.EditValue > 0 Then
@@ -257,57 +257,57 @@ Partial Public NotInheritable Class DataEntryForm3
                                     End If
                                     If phoneColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(phoneColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(phoneColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(phoneColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If PhoneBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If addressColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(addressColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(addressColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(addressColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If AddressBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If nameColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(nameColumnEdit.EditValue - 1), 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(nameColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(nameColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If NameBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If modelColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(modelColumnEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(modelColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(modelColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If modelBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If colorColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(colorColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(colorColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(colorColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If colorBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If remarkColumnsBox.Text.Length > 0 And remarkColumnsBox.Text <> CallerVerifier.GetString2(-1144099316) Then
@@ -315,24 +315,24 @@ Partial Public NotInheritable Class DataEntryForm3
                                         Dim hslbb As String = String.Empty
                                         For lki As Integer = 0 To arlr.Length - 1
                                             If arlr(lki) - 1 < _splitParts.Length Then
-                                                hslbb = hslbb & AppHelper.TruncateWithWarning(_splitParts(arlr(lki) - 1), 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144066343)
+                                                hslbb = hslbb & AppHelper.TruncateWithWarning(_splitParts(arlr(lki) - 1), 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144066343)
                                             End If
                                         Next
                                         hslbb = hslbb.Substring(0, hslbb.Length - 1)
                                         xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & hslbb & CallerVerifier.GetString2(-1144016215)
                                     ElseIf remarkBox.Text.Length > 0 Then
-                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(remarkBox.Text, 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(remarkBox.Text, 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                     End If
                                     Dim mbu As Decimal = 0
                                     If SearchBox.EditValue > 0 Then
                                         If _splitParts(SearchBox.EditValue - 1).Length = 0 Or Not IsNumeric(_splitParts(SearchBox.EditValue - 1)) Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1143510834) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1143510834) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144016215)
                                         Else
                                             mbu = Math.Round(Convert.ToDecimal(_splitParts(SearchBox.EditValue - 1).Replace("."c, ","c)), FormLauncher.QuantityPrecision)
                                             If mbu >= 0 Then
-                                                xcmd2 = xcmd2 & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1143510822) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1143510822) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144506462) & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144506462) & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
                                     End If
@@ -364,47 +364,47 @@ Partial Public NotInheritable Class DataEntryForm3
                                         xcmd2 = am.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(detailKeyBox.Text) & CallerVerifier.GetString2(-1144016215)
                                         If detailNameColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(detailNameColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(detailNameColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(detailNameColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
 
                                         If commentColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(commentColumnEdit.EditValue - 1), 10, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(commentColumnEdit.EditValue - 1), 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(commentColumnEdit.EditValue - 1), 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
                                             If CommentBox.Text.Length > 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
 
                                         If notesColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(notesColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(notesColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(notesColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
                                             If NotesBox.Text.Length > 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
 
                                         If titleColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(titleColumnEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(titleColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(titleColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
                                             If TitleBox.Text.Length > 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
 
@@ -485,11 +485,11 @@ Partial Public NotInheritable Class DataEntryForm3
                 Dim am As Integer
                 Try
                     If ItemsView.DataRowCount > 0 Then
-                        ProgressBarControl1.Properties.Step = 1
-                        ProgressBarControl1.Properties.PercentView = False
-                        ProgressBarControl1.Properties.Maximum = ItemsView.DataRowCount
-                        ProgressBarControl1.Properties.Minimum = 0
-                        ProgressBarControl1.EditValue = 0
+                        ProgressBar1.Properties.Step = 1
+                        ProgressBar1.Properties.PercentView = False
+                        ProgressBar1.Properties.Maximum = ItemsView.DataRowCount
+                        ProgressBar1.Properties.Minimum = 0
+                        ProgressBar1.EditValue = 0
                         Try
                             For i As Integer = 0 To ItemsView.DataRowCount - 1
                                 rowno = (i + 1).ToString & TranslationModule.Translate(CallerVerifier.GetString2(-1143120909))
@@ -511,8 +511,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                             _splitParts(z) = _splitParts(z).Trim()
                                         Next
                                     End If
-                                    ProgressBarControl1.PerformStep()
-                                    ProgressBarControl1.Update()
+                                    ProgressBar1.PerformStep()
+                                    ProgressBar1.Update()
                                     currentValueBox.Text = _splitParts(0)
                                     Refresh()
                                     xcmd = CallerVerifier.GetString2(-1143511310)
@@ -556,7 +556,7 @@ Partial Public NotInheritable Class DataEntryForm3
                                     If SearchBox.EditValue > 0 Then
                                         xcmd = xcmd & CallerVerifier.GetString2(-1143511124)
                                     End If
-                                    xcmd2 = warehouseLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144506512)
+                                    xcmd2 = warehouseLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144506512)
                                     If autoCodeCheck.Checked = True Then
                                         lastCode = lastCode + 1
                                         xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & lastCode.ToString.PadLeft(CInt(codeDigitsEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
@@ -567,63 +567,63 @@ Partial Public NotInheritable Class DataEntryForm3
                                             oletran.Rollback()
                                             Exit For
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(codeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144246835)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(codeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144246835)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If descriptionColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(descriptionColumnEdit.EditValue - 1), 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 100, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(descriptionColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(_splitParts(descriptionColumnEdit.EditValue - 1)), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(descriptionColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(_splitParts(descriptionColumnEdit.EditValue - 1)), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
-                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
-                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(descriptionBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NumberToWords.SpellOutDigits(descriptionBox.Text), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                     End If
                                     If categoryColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(categoryColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(categoryColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(categoryColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If categoryBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(categoryBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If barcodeColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(barcodeColumnEdit.EditValue - 1), 12, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(barcodeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(barcodeColumnEdit.EditValue - 1), 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If barcodeBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(barcodeBox.Text, 12, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144106143)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If emailColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(emailColumnEdit.EditValue - 1), 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(emailColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(emailColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If EmailBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(EmailBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If brandColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(brandColumnEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(brandColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(brandColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If brandBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(brandBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If unitColumnEdit.EditValue > 0 Then
@@ -662,57 +662,57 @@ Partial Public NotInheritable Class DataEntryForm3
                                     End If
                                     If phoneColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(phoneColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(phoneColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(phoneColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If PhoneBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(PhoneBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If addressColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(addressColumnEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(addressColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(addressColumnEdit.EditValue - 1), 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If AddressBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(AddressBox.Text, 20, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If nameColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(nameColumnEdit.EditValue - 1), 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(nameColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(nameColumnEdit.EditValue - 1), 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If NameBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NameBox.Text, 15, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144184595)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If modelColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(modelColumnEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(modelColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(modelColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If modelBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(modelBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333101)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If colorColumnEdit.EditValue > 0 Then
                                         If AppHelper.TruncateWithWarning(_splitParts(colorColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(colorColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(colorColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     Else
                                         If colorBox.Text.Length > 0 Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(colorBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328739)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                     End If
                                     If remarkColumnsBox.Text.Length > 0 And remarkColumnsBox.Text <> CallerVerifier.GetString2(-1144099316) Then
@@ -720,24 +720,24 @@ Partial Public NotInheritable Class DataEntryForm3
                                         Dim hslbb As String = String.Empty
                                         For lki As Integer = 0 To arlr.Length - 1
                                             If arlr(lki) - 1 < _splitParts.Length Then
-                                                hslbb = hslbb & AppHelper.TruncateWithWarning(_splitParts(arlr(lki) - 1), 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144066343)
+                                                hslbb = hslbb & AppHelper.TruncateWithWarning(_splitParts(arlr(lki) - 1), 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144066343)
                                             End If
                                         Next
                                         hslbb = hslbb.Substring(0, hslbb.Length - 1)
                                         xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & hslbb & CallerVerifier.GetString2(-1144016215)
                                     ElseIf remarkBox.Text.Length > 0 Then
-                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(remarkBox.Text, 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                        xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(remarkBox.Text, 1000, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144211503)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                     End If
                                     Dim mbu As Decimal = 0
                                     If SearchBox.EditValue > 0 Then
                                         If _splitParts(SearchBox.EditValue - 1).Length = 0 Or Not IsNumeric(_splitParts(SearchBox.EditValue - 1)) Then
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1143510742) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144506512)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1143510742) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144506512)
                                         Else
                                             mbu = Math.Round(Convert.ToDecimal(_splitParts(SearchBox.EditValue - 1).Replace("."c, ","c)), FormLauncher.QuantityPrecision)
                                             If mbu >= 0 Then
-                                                xcmd2 = xcmd2 & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1143510746) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144506512)
+                                                xcmd2 = xcmd2 & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1143510746) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144506512)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144506462) & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144506512)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144506462) & AppHelper.NormalizeDecimalPoint(CStr(mbu)) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(DateTimePicker1_4.Text) & CallerVerifier.GetString2(-1144506512)
                                             End If
                                         End If
                                     End If
@@ -769,47 +769,47 @@ Partial Public NotInheritable Class DataEntryForm3
                                         xcmd2 = am.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(detailKeyBox.Text) & CallerVerifier.GetString2(-1144016215)
                                         If detailNameColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(detailNameColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(detailNameColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(detailNameColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
-                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                            xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(detailNameBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144118336)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                         End If
 
                                         If commentColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(commentColumnEdit.EditValue - 1), 10, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(commentColumnEdit.EditValue - 1), 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(commentColumnEdit.EditValue - 1), 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
                                             If CommentBox.Text.Length > 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(CommentBox.Text, 10, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144168463)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
 
                                         If notesColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(notesColumnEdit.EditValue - 1), 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(notesColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(notesColumnEdit.EditValue - 1), 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
                                             If NotesBox.Text.Length > 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(NotesBox.Text, 50, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144672855)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
 
                                         If titleColumnEdit.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_splitParts(titleColumnEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(titleColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_splitParts(titleColumnEdit.EditValue - 1), 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         Else
                                             If TitleBox.Text.Length > 0 Then
-                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), logTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
+                                                xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TitleBox.Text, 60, HistoryView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328533)), HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), rowno) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         End If
 

@@ -42,25 +42,25 @@ Partial Public Class DataEntryForm3
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1144163779))
 					' EditValue is an Object and is converted to String late-bound. A Nothing
 					' value writes no text, which leaves an empty element in the file.
-					xlWT.WriteString(GetNeoApPais().EditValue)
+					xlWT.WriteString(NeoApPais.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143323445))
-					xlWT.WriteString(GetNeoApEmpre().EditValue)
+					xlWT.WriteString(NeoApEmpre.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1144232891))
-					xlWT.WriteString(GetNeoTecnEmpre().Text)
+					xlWT.WriteString(NeoTecnEmpre.Text)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1144293758))
-					xlWT.WriteString(AppHelper.GetLookUpValueOrNull(GetBiro(), False))
+					xlWT.WriteString(AppHelper.GetLookUpValueOrNull(Biro, False))
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -68,91 +68,91 @@ Partial Public Class DataEntryForm3
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563161))
 					' Checked is a Boolean, so the element holds its string form, for example
 					' "True" or "False".
-					xlWT.WriteString(GetCinta().Checked)
+					xlWT.WriteString(Cinta.Checked)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563298))
-					xlWT.WriteString(GetNeoApPais2().EditValue)
+					xlWT.WriteString(NeoApPais2.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143171483))
-					xlWT.WriteString(GetCcrcd09().Checked)
+					xlWT.WriteString(Ccrcd09.Checked)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143171479))
-					xlWT.WriteString(GetNeoTecnEmpre2().EditValue)
+					xlWT.WriteString(NeoTecnEmpre2.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563275))
-					xlWT.WriteString(GetNeoApEmpre2().EditValue)
+					xlWT.WriteString(NeoApEmpre2.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563928))
-					xlWT.WriteString(GetNeoApEmpre12().EditValue)
+					xlWT.WriteString(NeoApEmpre12.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563296))
-					xlWT.WriteString(GetPadre().EditValue)
+					xlWT.WriteString(Padre.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563877))
-					xlWT.WriteString(GetNeoTipoDoc().EditValue)
+					xlWT.WriteString(NeoTipoDoc.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563755))
-					xlWT.WriteString(GetTipodoc().EditValue)
+					xlWT.WriteString(Tipodoc.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563896))
-					xlWT.WriteString(GetNeoNumDoc().EditValue)
+					xlWT.WriteString(NeoNumDoc.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563736))
-					xlWT.WriteString(GetNeoNumDoc2().EditValue)
+					xlWT.WriteString(NeoNumDoc2.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1144339634))
-					xlWT.WriteString(AppHelper.GetLookUpValueOrNull(GetToTurn(), False))
+					xlWT.WriteString(AppHelper.GetLookUpValueOrNull(ToTurn, False))
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563717))
-					xlWT.WriteString(GetFacebook().EditValue)
+					xlWT.WriteString(Facebook.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1144339952))
-					xlWT.WriteString(AppHelper.GetLookUpValueOrNull(GetToDom0(), False))
+					xlWT.WriteString(AppHelper.GetLookUpValueOrNull(ToDom0, False))
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563767))
-					xlWT.WriteString(GetToDom().EditValue)
+					xlWT.WriteString(ToDom.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -164,7 +164,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563704))
-					xlWT.WriteString(GetNeoApEmpre5().EditValue)
+					xlWT.WriteString(NeoApEmpre5.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -176,7 +176,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563654))
-					xlWT.WriteString(GetNeoTelef1().EditValue)
+					xlWT.WriteString(NeoTelef1.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -188,7 +188,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563654))
-					xlWT.WriteString(GetNeoTelef1().EditValue)
+					xlWT.WriteString(NeoTelef1.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -200,7 +200,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563625))
-					xlWT.WriteString(GetNeoTelef3().EditValue)
+					xlWT.WriteString(NeoTelef3.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -212,103 +212,103 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563919))
-					xlWT.WriteString(GetNeoCiudad12().EditValue)
+					xlWT.WriteString(NeoCiudad12.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563808))
-					xlWT.WriteString(GetNeoMunic12().EditValue)
+					xlWT.WriteString(NeoMunic12.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563772))
-					xlWT.WriteString(GetNeoBarrio12().EditValue)
+					xlWT.WriteString(NeoBarrio12.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143564265))
-					xlWT.WriteString(GetNeoCalle().EditValue)
+					xlWT.WriteString(NeoCalle.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563683))
-					xlWT.WriteString(GetNeoNume().EditValue)
+					xlWT.WriteString(NeoNume.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143564284))
-					xlWT.WriteString(GetNeoApto().EditValue)
+					xlWT.WriteString(NeoApto.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563968))
-					xlWT.WriteString(GetNeoTelef4().EditValue)
+					xlWT.WriteString(NeoTelef4.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143564236))
-					xlWT.WriteString(GetNeoAut().EditValue)
+					xlWT.WriteString(NeoAut.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563052))
-					xlWT.WriteString(GetCcrcd10().Checked)
+					xlWT.WriteString(Ccrcd10.Checked)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1144123753))
-					xlWT.WriteString(GetNeoNotasCliente().EditValue)
+					xlWT.WriteString(NeoNotasCliente.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563067))
-					xlWT.WriteString(GetNeoApEmpre2_3().EditValue)
+					xlWT.WriteString(NeoApEmpre2_3.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563486))
-					xlWT.WriteString(GetNeoApEmpre2_4().EditValue)
+					xlWT.WriteString(NeoApEmpre2_4.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563471))
-					xlWT.WriteString(GetNeoApPais2_2().EditValue)
+					xlWT.WriteString(NeoApPais2_2.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563437))
-					xlWT.WriteString(GetNeoApEmpre2_11().EditValue)
+					xlWT.WriteString(NeoApEmpre2_11.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563520))
-					xlWT.WriteString(GetNeoApEmpre2_10().EditValue)
+					xlWT.WriteString(NeoApEmpre2_10.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563455))
-					xlWT.WriteString(GetApartadoAereo().EditValue)
+					xlWT.WriteString(ApartadoAereo.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563018))
-					xlWT.WriteString(GetTokAut().EditValue)
+					xlWT.WriteString(TokAut.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -320,7 +320,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563502))
-					xlWT.WriteString(GetCequen().EditValue)
+					xlWT.WriteString(Cequen.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try
@@ -332,7 +332,7 @@ Partial Public Class DataEntryForm3
 				End Try
 				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563038))
-					xlWT.WriteString(GetAublica().EditValue)
+					xlWT.WriteString(Aublica.EditValue)
 					xlWT.WriteEndElement()
 				Catch ex As Exception
 				End Try

@@ -168,4 +168,123 @@ Partial Public NotInheritable Class DataEntryForm3
                                MessageBoxIcon.Error)
         End Try
     End Function
+
+    ' The designer's component container, and the constructor that builds the form; no piece held them.
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ' Controls the code uses that no piece declares.
+    Friend WithEvents descriptionBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents descriptionColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stageColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents codeColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents locationLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents detailNameColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents categoryBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents categoryColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents barcodeBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents barcodeColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents emailColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents brandBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents brandColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents phoneColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents addressColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents nameColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents modelBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents modelColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colorBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents colorColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents unitLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents commentColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents notesColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents titleColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stageBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents autoCodeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents locationColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents detailNameBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stageTypeColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents remarkBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents remarkColumnsBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents unitColumnEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents codeDigitsEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stageTypeBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents warehouseLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents detailCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents detailKeyBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZdtSrc As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents separatorBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents trimCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents currentValueBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZdtTnam As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents IZdtTname As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents IZbS11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoTelef1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Txt_CurCustomerGridColSearchWindow As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents KWCount As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS18 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS20 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS21 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS25 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS27 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS28 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS29 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZbS30 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZChk56 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents VCINT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IZChkB1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents NeoApEmpre12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Padre As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoTipoDoc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Tipodoc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoNumDoc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoNumDoc2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ToTurn As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Facebook As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ToDom0 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ToDom As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoTelef3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoCiudad12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoMunic12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoBarrio12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoCalle As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoNume As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoTelef4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoAut As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Ccrcd10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents NeoNotasCliente As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre2_3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre2_4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApPais2_2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre2_11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre2_10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ApartadoAereo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TokAut As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Cequen As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Aublica As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApPais As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoTecnEmpre As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Biro As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Cinta As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents NeoApPais2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Ccrcd09 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents NeoTecnEmpre2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NeoApEmpre2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Txt_LineCount As DevExpress.XtraEditors.TextEdit
 End Class
