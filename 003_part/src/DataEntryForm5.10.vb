@@ -308,7 +308,7 @@ Partial Public NotInheritable Class DataEntryForm5
                 ' Item status is logged only after the grid save reports success.
                 ExportHelper.LogItemStatus(_currentId)
                 If refreshAfter Then
-                    AfterPrimarySaved()
+                    LoadMasterGrid()
                 End If
             End If
         Catch
@@ -363,7 +363,7 @@ Partial Public NotInheritable Class DataEntryForm5
     Private Sub SaveDetailData(ByVal refreshAfter As Boolean)
         Try
             If GridHelper.SaveModifiedGridRows(Me, SummaryView, DetailKey, DetailCommand, _detailKeyColumn, DetailData, DetailColumnNames, DetailFieldNames, DetailRowLabels, DetailFieldList, RecordCountValues, False) Then
-                If refreshAfter Then AfterDetailSaved()
+                If refreshAfter Then LoadDetailGrid()
             End If
         Catch
         End Try

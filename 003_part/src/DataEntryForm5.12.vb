@@ -142,18 +142,18 @@ Partial Public NotInheritable Class DataEntryForm5
             FileDialog.FilterIndex = 2
 
             If FileDialog.ShowDialog = DialogResult.OK Then
-                TextEdit52.Text = FileDialog.FileName
+                _textEdit52.Text = FileDialog.FileName
                 ' The chosen folder is stored so the next browse opens there.
-                DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1144194133), Path.GetDirectoryName(TextEdit52.Text))
+                DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1144194133), Path.GetDirectoryName(_textEdit52.Text))
             End If
         Catch
         End Try
     End Sub
     Private Sub PreviewImageFile2(sender As Object, e As EventArgs)
         _isDirty = True
-        If File.Exists(TextEdit52.Text) = True Then
+        If File.Exists(_textEdit52.Text) = True Then
             ' Image.FromFile keeps the file open while the image is in use.
-            PictureEdit17.Image = Image.FromFile(TextEdit52.Text)
+            PictureEdit17.Image = Image.FromFile(_textEdit52.Text)
         Else
             ' A missing file or an empty path clears the preview.
             PictureEdit17.Image = Nothing
@@ -362,9 +362,9 @@ Partial Public NotInheritable Class DataEntryForm5
     End Sub
     Private Sub ApplyLookupFilter()
         Try
-            ' Only when _filterLookup is set are the rows limited to those matching
+            ' Only when _filterRows is set are the rows limited to those matching
             ' DataAccess.Yes2. Otherwise the filter is cleared.
-            If _filterLookup Then
+            If _filterRows Then
                 SearchLookUpField.Properties.View.ActiveFilterString = CallerVerifier.GetString2(-1144209232) & DataAccess.Yes2
             Else
                 SearchLookUpField.Properties.View.ActiveFilterString = String.Empty

@@ -34,7 +34,7 @@ Partial Public NotInheritable Class DataEntryForm5
             Dim initialFolder As String = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144209072), CallerVerifier.GetString2(-1144055172))
             ' An existing path takes precedence over the stored folder. Path.GetDirectoryName
             ' throws on illegal path characters, and that ends the method before the dialog opens.
-            If GetTextEdit9.Text.Length > 0 Then initialFolder = Path.GetDirectoryName(GetTextEdit9.Text)
+            If _textEdit9.Text.Length > 0 Then initialFolder = Path.GetDirectoryName(_textEdit9.Text)
             FileDialog.InitialDirectory = initialFolder
             FileDialog.Filter = CallerVerifier.GetString2(-1144055222)
             ' FilterIndex is 1-based, so this preselects the second description/pattern pair of
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
             ' The path is written only on OK. Assigning Text raises the editor's change event like
             ' a typed edit would.
-            If FileDialog.ShowDialog = DialogResult.OK Then GetTextEdit9.Text = FileDialog.FileName
+            If FileDialog.ShowDialog = DialogResult.OK Then _textEdit9.Text = FileDialog.FileName
         Catch
         End Try
 
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
         ' Image.FromFile keeps the file locked while the image is alive. A file that exists but
         ' cannot be decoded makes it throw, and nothing in this handler catches that.
-        If File.Exists(GetTextEdit9.Text) Then GetPictureEdit1.Image = Image.FromFile(GetTextEdit9.Text) Else GetPictureEdit1.Image = Nothing
+        If File.Exists(_textEdit9.Text) Then PictureEdit1.Image = Image.FromFile(_textEdit9.Text) Else PictureEdit1.Image = Nothing
 
     End Sub
 
@@ -336,9 +336,9 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208727)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(GetLookUpEdit1.EditValue, -1)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(LookUpEdit1.EditValue, -1)
                 ' The id is passed as text here, so the -1 fallback arrives as "-1".
-                Dim manufacturerForm As New ManufacturerGridForm(CallerVerifier.GetString2(-1144234385), String.Empty, CStr(id), True, True, True, GetLookUpEdit1, Nothing)
+                Dim manufacturerForm As New ManufacturerGridForm(CallerVerifier.GetString2(-1144234385), String.Empty, CStr(id), True, True, True, LookUpEdit1, Nothing)
                 Me.AddOwnedForm(manufacturerForm)
                 manufacturerForm.Show()
 
@@ -378,7 +378,7 @@ Partial Public NotInheritable Class DataEntryForm5
     Private Sub CopyTextWhenEmpty(ByVal sender As Object, ByVal e As EventArgs)
 
         Try
-            If (_autoFillEnabled And GetTextEdit9.Text = String.Empty) Then GetTextEdit9.Text = TotalBox.Text
+            If (_autoFillEnabled And _textEdit9.Text = String.Empty) Then _textEdit9.Text = TotalBox.Text
         Catch
         End Try
 

@@ -418,7 +418,7 @@ Partial Public Class DataEntryForm5
             ' A base of zero or less leaves the target unchanged. Text that does not parse in the
             ' current culture throws, and the target keeps its old value.
             If Convert.ToDecimal(CodeBox.Text) > 0 Then
-                GetTextEdit7.Text = Convert.ToDecimal(CDbl(CodeBox.Text) + CDbl(CodeBox.Text) * (CDbl(TextInput3.Text) / 100)).ToString(CallerVerifier.GetString2(-1144199916) & String.Empty.PadLeft(4, "0"c))
+                _textEdit7.Text = Convert.ToDecimal(CDbl(CodeBox.Text) + CDbl(CodeBox.Text) * (CDbl(TextInput3.Text) / 100)).ToString(CallerVerifier.GetString2(-1144199916) & String.Empty.PadLeft(4, "0"c))
             End If
         Catch ex As Exception
         End Try
@@ -518,7 +518,7 @@ Partial Public Class DataEntryForm5
     ''' </summary>
     Private Sub ExecuteSelectedAction(sender As Object, e As ItemClickEventArgs)
         Try
-            If Not GetCheckEdit1.Checked Then
+            If Not _checkEdit1.Checked Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144252708), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -538,7 +538,7 @@ Partial Public Class DataEntryForm5
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ExportHelper.SendNotice(_currentId)
             DataAccess2.ExecuteWithStatus(CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144207184) & _currentId.ToString & CallerVerifier.GetString2(-1144100262), 30, False, True, True)
-            GetTextEdit8.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+            _textEdit8.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -548,7 +548,7 @@ Partial Public Class DataEntryForm5
 
     Private Sub ExecuteAlternateAction(sender As Object, e As ItemClickEventArgs)
         Try
-            If Not GetCheckEdit1.Checked Then
+            If Not _checkEdit1.Checked Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144252708), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If

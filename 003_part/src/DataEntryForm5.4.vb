@@ -75,9 +75,9 @@ Partial Public NotInheritable Class DataEntryForm5
                 End If
             Next
 
-            ' Removed rows are counted through _removedRows, because the loop above only visits
+            ' Removed rows are counted through DeletedIds, because the loop above only visits
             ' rows the view still holds.
-            If _removedRows.Count > 0 Then Return True
+            If DeletedIds.Count > 0 Then Return True
 
             For j As Integer = 0 To SummaryView.DataRowCount - 1
                 _currentRow = SummaryView.GetDataRow(j)
@@ -159,8 +159,8 @@ Partial Public NotInheritable Class DataEntryForm5
             GetCaptionLabel2.Visible = False
             OptionalField1.Visible = False
             OptionalField2.Visible = False
-            GetLabel9.Visible = False
-            GetTextEdit7.Visible = False
+            _label9.Visible = False
+            _textEdit7.Visible = False
         Catch
         End Try
     End Sub

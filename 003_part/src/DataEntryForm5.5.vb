@@ -171,7 +171,7 @@ Partial Public NotInheritable Class DataEntryForm5
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144246587) & ex.Message.ToString(), 10000)
         Finally
             Me.GetBarSubMenu4.ClearLinks()
-            TranslationModule.TranslateForm(Me, Me.MainBarManager, Nothing)
+            TranslationModule.TranslateForm(Me, Me.BarManager1, Nothing)
             Me.Cursor = Cursors.Arrow
         End Try
     End Sub
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class DataEntryForm5
             GridHelper.FillControlValues(0, Me, Me.BoundControls, Me.FieldValues)
             Me.SavedNameText = Me.TitleBox.Text
             Me.SavedCodeText = Me.ReferenceBox.Text
-            Me.SavedNoteText = Me.GetTextEdit13.Text
+            Me.SavedNoteText = Me._textEdit13.Text
             Me.IsLoadingValues = False
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144246616)) & Me.MainTextEdit.Text & CallerVerifier.GetString2(-1144120496) & Me.SecondTextEdit.Text
             ' True skips the count queries here.

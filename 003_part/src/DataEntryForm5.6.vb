@@ -70,7 +70,7 @@ Partial Public NotInheritable Class DataEntryForm5
             FlagCheck6.Checked = True
             OptionCheck1.Checked = True ' stok default 
             LookUpBox2.EditValue = DBNull.Value
-            GetLookUpEdit2.EditValue = DBNull.Value
+            LookUpEdit2.EditValue = DBNull.Value
             LookUpBox3.EditValue = DBNull.Value
             FlagCheck7.Checked = False
             LookUpBox4.EditValue = DBNull.Value
@@ -78,35 +78,35 @@ Partial Public NotInheritable Class DataEntryForm5
             InfoText5.Text = String.Empty
             InfoText6.Text = String.Empty
             InfoText7.Text = String.Empty
-            GetTextEdit1.Text = String.Empty
-            GetTextEdit13.Text = String.Empty
-            GetTextEdit12.Text = String.Empty
-            GetTextEdit11.Text = String.Empty
-            GetTextEdit12.Text = String.Empty
+            _textEdit1.Text = String.Empty
+            _textEdit13.Text = String.Empty
+            _textEdit12.Text = String.Empty
+            _textEdit11.Text = String.Empty
+            _textEdit12.Text = String.Empty
             LookUpBox5.EditValue = DBNull.Value
             LookUpBox6.EditValue = DBNull.Value
             LookUpBox7.EditValue = DBNull.Value
             LookUpBox8.EditValue = DBNull.Value
-            GetLookUpEdit1.EditValue = DBNull.Value
+            LookUpEdit1.EditValue = DBNull.Value
             ' These two start at 1.0, not 0.0 like the surrounding value editors.
-            GetTextEdit8.EditValue = 1.0
-            GetTextEdit7.EditValue = 0.0
+            _textEdit8.EditValue = 1.0
+            _textEdit7.EditValue = 0.0
             ValueEdit7.EditValue = 1.0
-            GetTextEdit5.EditValue = 0.0
-            GetTextEdit4.EditValue = 0.0
-            GetTextEdit3.EditValue = 0.0
+            _textEdit5.EditValue = 0.0
+            _textEdit4.EditValue = 0.0
+            _textEdit3.EditValue = 0.0
             TextInput6.EditValue = 0.0
             ValueEdit8.EditValue = 0.0
-            GetCheckEdit2.Checked = False
-            GetCheckEdit3.Checked = True 'default 
-            GetCheckEdit4.Checked = True
-            GetCheckEdit1.Checked = False
+            _checkEdit2.Checked = False
+            checkEdit3.Checked = True 'default 
+            checkEdit4.Checked = True
+            _checkEdit1.Checked = False
             FlagCheck8.Checked = False
             OptionCheck2.Checked = False
-            GetTextEdit10.EditValue = 0
-            GetDateEdit1.Text = String.Empty
-            GetTextEdit9.Text = String.Empty
-            GetTextEdit14.EditValue = 0
+            _textEdit10.EditValue = 0
+            _dateEdit1.Text = String.Empty
+            _textEdit9.Text = String.Empty
+            _textEdit14.EditValue = 0
             DateInput1.Text = String.Empty
             DateField2.Text = String.Empty
             FlagCheck9.Checked = False
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class DataEntryForm5
             If _isNewRecord = True Then
                 ' All four date fields get the same short date for today.
                 DateField1.Text = AppHelper.GetTodayShortDate()
-                GetDateEdit1.Text = AppHelper.GetTodayShortDate()
+                _dateEdit1.Text = AppHelper.GetTodayShortDate()
                 DateInput1.Text = AppHelper.GetTodayShortDate()
                 DateField2.Text = AppHelper.GetTodayShortDate()
 
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class DataEntryForm5
                         LookUpBox7.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234168), CallerVerifier.GetString2(-1144033904))
                         ' Unlike the lookups above, this one falls back to DBNull.Value, so no
                         ' entry is selected when the setting is missing.
-                        GetLookUpEdit1.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234385), DBNull.Value)
+                        LookUpEdit1.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234385), DBNull.Value)
 
                     Else
                         ValueEdit16.EditValue = 1

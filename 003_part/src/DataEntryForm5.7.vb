@@ -51,7 +51,7 @@ Partial Public NotInheritable Class DataEntryForm5
             GridHelper.BindLookUpFromFile(GetLookUpField3, GetLookUpField3.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             GridHelper.BindSearchLookUpFromDatabase(FolderSearchLookUp, FolderSearchLookUp.Properties.View, FolderSearchLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), String.Empty, True, True)
 
-            ' The extra lookups, the option lookups and GetLookUpEdit1 are tagged and bound only
+            ' The extra lookups, the option lookups and LookUpEdit1 are tagged and bound only
             ' when element 2 of FormLauncher.CodeChars matches. Otherwise they keep whatever they
             ' held before.
             If CStr(FormLauncher.CodeChars(2)) = CallerVerifier.GetString2(-1144101506) Then
@@ -72,8 +72,8 @@ Partial Public NotInheritable Class DataEntryForm5
                 ExtraLookUp4.Tag = CallerVerifier.GetString2(-1144257754) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257401), String.Empty, False) & CallerVerifier.GetString2(-1144257431)
                 GridHelper.BindLookUpFromFile(ExtraLookUp4, ExtraLookUp4.Tag, CallerVerifier.GetString2(-1144234482), CallerVerifier.GetString2(-1144234034), String.Empty, False, 12)
 
-                GetLookUpEdit1.Tag = CallerVerifier.GetString2(-1144257454) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257107), String.Empty, False) & CallerVerifier.GetString2(-1144257097)
-                GridHelper.BindLookUpFromFile(GetLookUpEdit1, GetLookUpEdit1.Tag, CallerVerifier.GetString2(-1144234385), CallerVerifier.GetString2(-1144234449), String.Empty, False, 12)
+                LookUpEdit1.Tag = CallerVerifier.GetString2(-1144257454) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257107), String.Empty, False) & CallerVerifier.GetString2(-1144257097)
+                GridHelper.BindLookUpFromFile(LookUpEdit1, LookUpEdit1.Tag, CallerVerifier.GetString2(-1144234385), CallerVerifier.GetString2(-1144234449), String.Empty, False, 12)
 
                 ' The four option lookups pass the same binding source argument and differ only in
                 ' their Tag.
@@ -94,8 +94,8 @@ Partial Public NotInheritable Class DataEntryForm5
             SeventhLookUp.Tag = CallerVerifier.GetString2(-1144256083) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144256192), String.Empty, False) & CallerVerifier.GetString2(-1144256213)
             GridHelper.BindLookUpFromFile(SeventhLookUp, SeventhLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256242), String.Empty, False, 12)
 
-            GetLookUpEdit2.Tag = CallerVerifier.GetString2(-1144256227)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit2, GetLookUpEdit2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            LookUpEdit2.Tag = CallerVerifier.GetString2(-1144256227)
+            GridHelper.BindLookUpFromFile(LookUpEdit2, LookUpEdit2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
             ChoiceEdit5.Tag = CallerVerifier.GetString2(-1144255518) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255665), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
             GridHelper.BindLookUpFromFile(ChoiceEdit5, ChoiceEdit5.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class DataEntryForm5
                         ' Each sync mode has its own check box. When that box is unchecked, the
                         ' record stays saved locally and only an alert is shown.
                         If DatabaseHelper.SyncMode = 1 Then
-                            If Not GetCheckEdit1.Checked Then
+                            If Not _checkEdit1.Checked Then
                                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144252708), 10000)
                             Else
                                 RemoteSync.PublishPackage(_currentId, String.Empty)

@@ -152,7 +152,7 @@ Partial Public NotInheritable Class DataEntryForm5
                             FifthBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                             Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144246616)) + MainTextEdit.Text + CallerVerifier.GetString2(-1144120496) + SecondTextEdit.Text
                             ReloadRecord()
-                            SetModified(False)
+                            _isDirty = False
                             RefreshHistory()
                             Return True
                         Else
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class DataEntryForm5
                             If sek = -1 Then sek = 1
                         End If
                         If sek > 0 Then
-                            SetModified(False)
+                            _isDirty = False
                         Else
                             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If

@@ -116,7 +116,6 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _lookUp8 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _textEdit15 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _picture1 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _button9 As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
     ''' This dialog is one instance reused for every file pick, so its file name and filter carry
@@ -207,119 +206,14 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _textEdit20 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label34 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label35 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _group3 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label36 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label37 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit4 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _barSub5 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton24 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _label40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit23 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _checkEdit5 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _barSub6 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton25 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _lookUp13 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button23 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label41 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit6 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit24 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label42 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit25 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label43 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _button24 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _checkEdit7 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label44 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
     ''' <summary>
     ''' A SearchLookUpEdit shows its dropdown list through a GridView. The popup's columns and
     ''' search behaviour are set on that view, not on the editor itself.
     ''' </summary>
-    Friend WithEvents _gridView3 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _button25 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _barButton26 As DevExpress.XtraBars.BarButtonItem
     ''' <summary>
     ''' A check item flips its Checked state on each click. Code that reacts to that state should
     ''' read Checked, not count clicks.
     ''' </summary>
-    Friend WithEvents _barCheck1 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _barSub7 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton27 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _checkEdit8 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit9 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit10 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _tabPage6 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _lookUp14 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button26 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label45 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp15 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button27 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label46 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp16 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button28 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label47 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit26 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label48 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label49 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit27 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _lookUp17 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button29 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label50 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp18 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button30 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label51 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit11 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit12 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit13 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label52 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit28 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label53 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit29 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit30 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label54 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit31 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label55 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit32 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label56 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit33 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label57 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit34 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label58 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit35 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label59 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _picture3 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _button31 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit36 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label60 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit37 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label61 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label62 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit38 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label63 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit39 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label64 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit40 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit41 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label65 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit14 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _dateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _label66 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barSub8 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton28 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton29 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton30 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton31 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton32 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton33 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton34 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton35 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _textEdit42 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label67 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp19 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _group4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label70 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit43 As DevExpress.XtraEditors.TextEdit
@@ -512,4 +406,151 @@ Partial Public NotInheritable Class DataEntryForm5
     Private _searchEditor As DevExpress.XtraEditors.SearchLookUpEdit
     Private _isSearching As Boolean
     Private _isClosing As Boolean
+
+    ' Controls the code uses that no piece declares.
+    Friend WithEvents SearchLookUpField As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents TitleTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents RecordEditorLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FilePathBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BankNama1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents JenisVendor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents KeepMarginCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PreviewPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents FirstStatusIcon As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SecondStatusIcon As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents ToggleCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarCheckItem164 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ReferenceBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TitleBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExportSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents SixthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SeventhLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents PictureEdit17 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents ItemSelectorLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TaxClassLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LengthClassLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents EntryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents WeightClassLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents RecordGridLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents PageLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ParentLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ProcessButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FolderBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ShowCountsCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DateField2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LookUpBox11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DateField1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LookUpBox6 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox8 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox7 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ChoiceEdit5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DetailLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DetailLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents NameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FolderSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents ExtraLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExtraLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExtraLookUp3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExtraLookUp4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents VendorNoRek As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BankNoRek1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents spinEdit1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit3 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit4 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit5 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit6 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit7 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit8 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MainCopyEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MainCopyEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TitleCopyEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookupDialogEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpelledTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PublishCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelBox As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents AlternateAmountBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionalField1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionalField2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NinthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TenthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EleventhTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SixthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SeventhButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EighthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AddBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FlagCheck8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents InfoText8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck11 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck13 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox9 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoText12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PriceListLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents AccountBalanceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RetailBalanceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck14 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ValueEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit18 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpBox1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoText4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ValueEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ValueEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FlagCheck7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoText5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SyncCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TransactionDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents OptionCheck4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OptionCheck5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DurasiPembayaran As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents EighthLookUp As DevExpress.XtraEditors.LookUpEdit
 End Class
