@@ -27,19 +27,19 @@ Partial Public NotInheritable Class EntryEditForm7
             AppHelper.SaveLookUpRegistryValue(LookUpEdit4, CallerVerifier.GetString2(-1144342270))
 
             GridHelper.SaveSearchLookUpValue(SearchLookUpEdit1, CallerVerifier.GetString2(-1144341781))
-            GridHelper.SaveSearchLookUpValue(SearchLookUpEdit6, CallerVerifier.GetString2(-1144341767))
-            GridHelper.SaveSearchLookUpValue(SearchLookUpEdit45, CallerVerifier.GetString2(-1144341809))
+            GridHelper.SaveSearchLookUpValue(SearchLookUpEdit3, CallerVerifier.GetString2(-1144341767))
+            GridHelper.SaveSearchLookUpValue(GetSearchLookUpEdit45, CallerVerifier.GetString2(-1144341809))
             GridHelper.SaveSearchLookUpValue(SearchLookUpEdit4, CallerVerifier.GetString2(-1144341795))
 
-            AppHelper.SaveCheckRegistryValue(CheckEdit7, CallerVerifier.GetString2(-1144341854))
-            AppHelper.SaveCheckRegistryValue(CheckEdit6, CallerVerifier.GetString2(-1144341834))
-            AppHelper.SaveCheckRegistryValue(DetailsCheckEdit, CallerVerifier.GetString2(-1144341861))
+            AppHelper.SaveCheckRegistryValue(GetCheckEdit7, CallerVerifier.GetString2(-1144341854))
+            AppHelper.SaveCheckRegistryValue(GetCheckEdit6, CallerVerifier.GetString2(-1144341834))
+            AppHelper.SaveCheckRegistryValue(GetEnableCheck, CallerVerifier.GetString2(-1144341861))
             AppHelper.SaveCheckRegistryValue(CheckEdit16, CallerVerifier.GetString2(-1144341906))
             AppHelper.SaveMemoRegistryValue(MemoEdit1, CallerVerifier.GetString2(-1144341937))
             AppHelper.SaveMemoRegistryValue(MemoEdit2, CallerVerifier.GetString2(-1144341922))
             ' This value is written to SettingsKey directly as a String. HandleFormLoad reads the
             ' same key back before checking that the value is still in the list.
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341972), AppHelper.GetLookUpValueOrNull(LookUpEdit33, False), Microsoft.Win32.RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341972), AppHelper.GetLookUpValueOrNull(GetLookUpEdit33, False), Microsoft.Win32.RegistryValueKind.String)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
@@ -73,16 +73,16 @@ Partial Public NotInheritable Class EntryEditForm7
 
             DateEdit1.DateTime = Now
             TimeEdit1.Time = Now
-            LookUpEdit33.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(LookUpEdit33, LookUpEdit33.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
+            GetLookUpEdit33.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(GetLookUpEdit33, GetLookUpEdit33.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
             ' A saved value that is empty or no longer in the list fails validation. In that case
             ' the configured default is used if it has a value; otherwise the control is left as
             ' it is.
-            GridHelper.SetLookUpEditValue(LookUpEdit33, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341972), String.Empty), False)
-            If GridHelper.ValidateLookUpEdit(LookUpEdit33, String.Empty, False, False) = False Then
+            GridHelper.SetLookUpEditValue(GetLookUpEdit33, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341972), String.Empty), False)
+            If GridHelper.ValidateLookUpEdit(GetLookUpEdit33, String.Empty, False, False) = False Then
                 If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then
 
-                    LookUpEdit33.EditValue = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
+                    GetLookUpEdit33.EditValue = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
                 End If
             End If
             LookUpEdit1.Tag = CallerVerifier.GetString2(-1144342006) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
@@ -101,15 +101,15 @@ Partial Public NotInheritable Class EntryEditForm7
             SearchLookUpEdit1.Tag = CallerVerifier.GetString2(-1144341691) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144254220)
             SearchLookUpEdit2.Tag = SearchLookUpEdit1.Tag
             GetSearchLookUp.Tag = SearchLookUpEdit1.Tag
-            SearchLookUpEdit59.Tag = SearchLookUpEdit1.Tag
-            SearchLookUpEdit6.Tag = SearchLookUpEdit1.Tag
-            SearchLookUpEdit45.Tag = SearchLookUpEdit1.Tag
+            GetSearchLookUpEdit59.Tag = SearchLookUpEdit1.Tag
+            SearchLookUpEdit3.Tag = SearchLookUpEdit1.Tag
+            GetSearchLookUpEdit45.Tag = SearchLookUpEdit1.Tag
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit1, SearchLookUpEdit1.Properties.View, SearchLookUpEdit1.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit2, SearchLookUpEdit2.Properties.View, SearchLookUpEdit2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUp, SearchLookUpEdit2.Properties.View, GetSearchLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
-            GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit59, SearchLookUpEdit2.Properties.View, SearchLookUpEdit59.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
-            GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit6, SearchLookUpEdit6.Properties.View, SearchLookUpEdit6.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
-            GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit45, SearchLookUpEdit6.Properties.View, SearchLookUpEdit45.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUpEdit59, SearchLookUpEdit2.Properties.View, GetSearchLookUpEdit59.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit3, SearchLookUpEdit3.Properties.View, SearchLookUpEdit3.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUpEdit45, SearchLookUpEdit3.Properties.View, GetSearchLookUpEdit45.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, True, True)
             LookUpEdit3.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
             GridHelper.BindLookUpFromFile(LookUpEdit3, LookUpEdit3.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
             LookUpEdit2.Tag = CallerVerifier.GetString2(-1144213995) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144213609)
@@ -125,9 +125,9 @@ Partial Public NotInheritable Class EntryEditForm7
                 _lookupQuery = CallerVerifier.GetString2(-1144340844) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
             End If
             ' Both controls share this query, and the field keeps it after loading.
-            LinkedLookUpEdit.Tag = _lookupQuery
+            GetLookUpEdit3.Tag = _lookupQuery
             GetSortLookUp.Tag = _lookupQuery
-            GridHelper.BindLookUpFromFile(LinkedLookUpEdit, LinkedLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(GetLookUpEdit3, GetLookUpEdit3.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(GetSortLookUp, GetSortLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
 
@@ -151,19 +151,19 @@ Partial Public NotInheritable Class EntryEditForm7
             OnPrimaryLookupChanged(Nothing, Nothing)
 
 
-            GridHelper.LoadSearchLookUpValue(SearchLookUpEdit6, CallerVerifier.GetString2(-1144341767))
+            GridHelper.LoadSearchLookUpValue(SearchLookUpEdit3, CallerVerifier.GetString2(-1144341767))
             ' Each recalculation follows the restore of the lookup it depends on. Moving one above
             ' its restore would compute from an empty value.
             RecalculateFirst(Nothing, Nothing)
-            GridHelper.LoadSearchLookUpValue(SearchLookUpEdit45, CallerVerifier.GetString2(-1144341809))
+            GridHelper.LoadSearchLookUpValue(GetSearchLookUpEdit45, CallerVerifier.GetString2(-1144341809))
             RecalculateSecond(Nothing, Nothing)
             GridHelper.LoadLookUpValue(LookUpEdit3, CallerVerifier.GetString2(-1144342208))
 
             GridHelper.LoadLookUpValue(LookUpEdit2, CallerVerifier.GetString2(-1144342185))
 
-            GridHelper.LoadCheckEditValue(CheckEdit7, CallerVerifier.GetString2(-1144341854))
-            GridHelper.LoadCheckEditValue(DetailsCheckEdit, CallerVerifier.GetString2(-1144341861))
-            GridHelper.LoadCheckEditValue(CheckEdit6, CallerVerifier.GetString2(-1144341834))
+            GridHelper.LoadCheckEditValue(GetCheckEdit7, CallerVerifier.GetString2(-1144341854))
+            GridHelper.LoadCheckEditValue(GetEnableCheck, CallerVerifier.GetString2(-1144341861))
+            GridHelper.LoadCheckEditValue(GetCheckEdit6, CallerVerifier.GetString2(-1144341834))
             GridHelper.LoadCheckEditValue(CheckEdit16, CallerVerifier.GetString2(-1144341906))
 
 
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class EntryEditForm7
     Private Function ValidateInput() As Boolean
         Try
             ' A zero amount is rejected before any lookup is checked.
-            If TextEdit30.EditValue = 0 Then
+            If GetTextEdit30.EditValue = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144340582)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -218,9 +218,9 @@ Partial Public NotInheritable Class EntryEditForm7
                 Return False
             End If
 
-            ' These four selections are required only while DetailsCheckEdit is checked. Otherwise
+            ' These four selections are required only while GetEnableCheck is checked. Otherwise
             ' they may stay empty.
-            If DetailsCheckEdit.Checked Then
+            If GetEnableCheck.Checked Then
                 If GridHelper.ValidateLookUpEdit(LookUpEdit4, String.Empty, False, False) = False Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144356493)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
@@ -229,11 +229,11 @@ Partial Public NotInheritable Class EntryEditForm7
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144356124)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
-                If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit6, String.Empty, False, False) = False Then
+                If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) = False Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144356197)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
-                If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit45, String.Empty, False, False) = False Then
+                If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUpEdit45, String.Empty, False, False) = False Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144356352)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -251,11 +251,11 @@ Partial Public NotInheritable Class EntryEditForm7
     ''' </summary>
     Private Sub ClearInputs()
 
-        TextEdit10.Text = String.Empty
+        GetTextEdit10.Text = String.Empty
         TextEdit8.Text = String.Empty
 
-        PictureEdit13.Image = ImageResources.GetBitmap0142()
-        PictureEdit14.Image = ImageResources.GetBitmap0142()
+        PictureEdit15.Image = ImageResources.GetBitmap0142()
+        GetPictureEdit14.Image = ImageResources.GetBitmap0142()
     End Sub
 
 End Class

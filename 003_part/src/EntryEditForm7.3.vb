@@ -26,8 +26,8 @@ Partial Public NotInheritable Class EntryEditForm7
             Dim dt As DataTable = DataAccess2.FillDataTable(SQLString, CallerVerifier.GetString2(-1144214960))
             dt.PrimaryKey = {dt.Columns(CallerVerifier.GetString2(-1144101327))}
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144355791) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144355367) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144355453) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144355473) & SearchLookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & PostsAccountKt.EditValue.ToString
-            If GridHelper.ValidateSearchLookUpEdit(PostsObjectDt, String.Empty, False, False) Then DataAccess.ControlTypeName &= CallerVerifier.GetString2(-1144066343) & PostsObjectDt.EditValue.ToString
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144355791) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144355367) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144355453) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144355473) & SearchLookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & SearchLookUpEdit3.EditValue.ToString
+            If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit2, String.Empty, False, False) Then DataAccess.ControlTypeName &= CallerVerifier.GetString2(-1144066343) & SearchLookUpEdit2.EditValue.ToString
             If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then DataAccess.ControlTypeName &= CallerVerifier.GetString2(-1144066343) & GetSearchLookUp().EditValue.ToString
             If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUpEdit59(), String.Empty, False, False) Then DataAccess.ControlTypeName &= CallerVerifier.GetString2(-1144066343) & GetSearchLookUpEdit59().EditValue.ToString
             If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUpEdit45(), String.Empty, False, False) Then DataAccess.ControlTypeName &= CallerVerifier.GetString2(-1144066343) & GetSearchLookUpEdit45().EditValue.ToString
@@ -97,9 +97,9 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
                     End If
 
-                    If GridHelper.ValidateSearchLookUpEdit(PostsObjectDt, String.Empty, False, False) Then
+                    If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit2, String.Empty, False, False) Then
 
-                        rowKt = FindRowByNumber(TableObjectRows, CInt(PostsObjectDt.EditValue))
+                        rowKt = FindRowByNumber(TableObjectRows, CInt(SearchLookUpEdit2.EditValue))
 
                         If rowKt Is Nothing Then
                             sqlTrans.Rollback() : Exit Sub
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     End If
 
 
-                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144252568) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + DiscountEdit.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144252568) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + TextEdit67.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
 
                     sqlCmd.CommandText = SQLString
                     sqlCmd.ExecuteNonQuery()
@@ -160,13 +160,13 @@ Partial Public NotInheritable Class EntryEditForm7
                         Selected.Add(ChekLastId)
 
                         If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(RateLabel1.Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(PercentLabel3.Text)), Currency)
                             If SQLString.Length > 0 Then
                                 sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
                             End If
                         End If
 
-                        If GridHelper.ValidateSearchLookUpEdit(PostsObjectDt, String.Empty, False, False) Then
+                        If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit2, String.Empty, False, False) Then
                             SQLString = BuildInvoiceLine(ChekLastId, rowKt, TextEdit4.Text, TextEdit2.Text, 1, CDec(TextEdit9.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel1().Text)), Currency)
                             If SQLString.Length > 0 Then
                                 sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
 
                         If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(DiscountEdit.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(TextEdit67.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
                             If SQLString.Length > 0 Then
                                 sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
                             End If
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         sqlTrans.Rollback() : Exit Sub
                     End If
 
-                    If SecondDocumentCheck.Checked Then
+                    If GetEnableCheck.Checked Then
 
                         SQLString = CallerVerifier.GetString2(-1144355073) & LookUpEdit4.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = SQLString
@@ -253,9 +253,9 @@ Partial Public NotInheritable Class EntryEditForm7
                         sqlCmd.CommandText = SQLString
                         DocId = CInt(sqlCmd.ExecuteScalar)
 
-                        If GridHelper.ValidateSearchLookUpEdit(PostsAccountKt, String.Empty, False, False) Then
+                        If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) Then
 
-                            rowDt = FindRowByNumber(TableObjectRows, CInt(PostsAccountKt.EditValue))
+                            rowDt = FindRowByNumber(TableObjectRows, CInt(SearchLookUpEdit3.EditValue))
 
                             If rowDt Is Nothing Then
                                 sqlTrans.Rollback() : Exit Sub
@@ -313,15 +313,15 @@ Partial Public NotInheritable Class EntryEditForm7
 
                             Selected.Add(ChekLastIdKt)
 
-                            If GridHelper.ValidateSearchLookUpEdit(PostsAccountKt, String.Empty, False, False) Then
-                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowDt, TextEdit6.Text, UnitEditKt1.Text, 1, CDec(TextEdit8.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(RateLabelKt1.Text)), Currency)
+                            If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) Then
+                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowDt, TextEdit6.Text, TextEdit7.Text, 1, CDec(TextEdit8.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(PercentLabel2.Text)), Currency)
                                 If SQLString.Length > 0 Then
                                     sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
                                 End If
                             End If
 
                             If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUpEdit45(), String.Empty, False, False) Then
-                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowKt, GetTextEdit42().Text, UnitEditKt2.Text, 1, CDec(GetTextEdit40().EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel36().Text)), Currency)
+                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowKt, GetTextEdit42().Text, TextEdit44.Text, 1, CDec(GetTextEdit40().EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel36().Text)), Currency)
                                 If SQLString.Length > 0 Then
                                     sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
                                 End If
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             SQLString = CallerVerifier.GetString2(-1144350035) & IIf(Currency, DataAccess.ExportFolderName, CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144350056) & ChekLastIdKt.ToString & CallerVerifier.GetString2(-1144100262)
                             sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
 
-                            If SecondDocumentCheck.Checked Then
+                            If GetEnableCheck.Checked Then
                                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144349751) & ChekLastId.ToString & CallerVerifier.GetString2(-1144066343) & ChekLastIdKt.ToString & CallerVerifier.GetString2(-1144066343) & IIf(GetEnableCheck().Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & CallerVerifier.GetString2(-1144100262)
                                 sqlCmd.CommandText = DataAccess.ControlTypeName
                                 sqlCmd.ExecuteNonQuery()
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
                             GridHelper.ShowWarningNotice(String.Empty)
 
-                            StartRefreshAsync(ChekLastId, ChekLastIdKt)
+                            ImportAndPrint(ChekLastId, ChekLastIdKt)
 
                         Else
                             sqlTrans.Rollback()
@@ -454,9 +454,9 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
                     End If
 
-                    If GridHelper.ValidateSearchLookUpEdit(PostsObjectDt, String.Empty, False, False) Then
+                    If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit2, String.Empty, False, False) Then
 
-                        rowKt = FindRowByNumber(TableObjectRows, CInt(PostsObjectDt.EditValue))
+                        rowKt = FindRowByNumber(TableObjectRows, CInt(SearchLookUpEdit2.EditValue))
 
                         If rowKt Is Nothing Then
                             accessTransaction.Rollback() : Exit Sub
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     End If
 
 
-                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144349246) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + DiscountEdit.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144349224)
+                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144349246) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + TextEdit67.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144349224)
 
                     accessCommand.CommandText = SQLString
                     accessCommand.ExecuteNonQuery()
@@ -519,14 +519,14 @@ Partial Public NotInheritable Class EntryEditForm7
                         Selected.Add(ChekLastId)
 
                         If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(RateLabel1.Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(PercentLabel3.Text)), Currency)
                             If SQLString.Length > 0 Then
                                 accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                             End If
 
                         End If
 
-                        If GridHelper.ValidateSearchLookUpEdit(PostsObjectDt, String.Empty, False, False) Then
+                        If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit2, String.Empty, False, False) Then
 
                             SQLString = BuildInvoiceLine(ChekLastId, rowKt, TextEdit4.Text, TextEdit3.Text, 1, CDec(TextEdit9.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel1().Text)), Currency)
                             If SQLString.Length > 0 Then
@@ -536,7 +536,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
 
                         If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(DiscountEdit.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(TextEdit67.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
                             If SQLString.Length > 0 Then
                                 accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                             End If
@@ -595,7 +595,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         accessTransaction.Rollback() : Exit Sub
                     End If
 
-                    If SecondDocumentCheck.Checked Then
+                    If GetEnableCheck.Checked Then
 
                         SQLString = CallerVerifier.GetString2(-1144349925) & LookUpEdit4.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         accessCommand.CommandText = SQLString
@@ -618,9 +618,9 @@ Partial Public NotInheritable Class EntryEditForm7
                         accessCommand.CommandText = SQLString
                         DocId = CInt(accessCommand.ExecuteScalar)
 
-                        If GridHelper.ValidateSearchLookUpEdit(PostsAccountKt, String.Empty, False, False) Then
+                        If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) Then
 
-                            rowDt = FindRowByNumber(TableObjectRows, CInt(PostsAccountKt.EditValue))
+                            rowDt = FindRowByNumber(TableObjectRows, CInt(SearchLookUpEdit3.EditValue))
 
                             If rowDt Is Nothing Then
                                 accessTransaction.Rollback() : Exit Sub
@@ -679,8 +679,8 @@ Partial Public NotInheritable Class EntryEditForm7
 
                             Selected.Add(ChekLastIdKt)
 
-                            If GridHelper.ValidateSearchLookUpEdit(PostsAccountKt, String.Empty, False, False) Then
-                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowDt, TextEdit6.Text, UnitEditKt1.Text, 1, CDec(TextEdit8.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(RateLabelKt1.Text)), Currency)
+                            If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) Then
+                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowDt, TextEdit6.Text, TextEdit7.Text, 1, CDec(TextEdit8.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(PercentLabel2.Text)), Currency)
                                 If SQLString.Length > 0 Then
                                     accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                                 End If
@@ -688,7 +688,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             End If
 
                             If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUpEdit45(), String.Empty, False, False) Then
-                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowKt, GetTextEdit42().Text, UnitEditKt2.Text, 1, CDec(GetTextEdit40().EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel36().Text)), Currency)
+                                SQLString = BuildInvoiceLine(ChekLastIdKt, rowKt, GetTextEdit42().Text, TextEdit44.Text, 1, CDec(GetTextEdit40().EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel36().Text)), Currency)
                                 If SQLString.Length > 0 Then
                                     accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                                 End If
@@ -737,7 +737,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             SQLString = CallerVerifier.GetString2(-1144350035) & IIf(Currency, DataAccess.ExportFolderName, CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144350056) & ChekLastIdKt.ToString & CallerVerifier.GetString2(-1144100262)
                             accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
 
-                            If SecondDocumentCheck.Checked Then
+                            If GetEnableCheck.Checked Then
                                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144349751) & ChekLastId.ToString & CallerVerifier.GetString2(-1144066343) & ChekLastIdKt.ToString & CallerVerifier.GetString2(-1144066343) & IIf(GetEnableCheck().Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & CallerVerifier.GetString2(-1144100262)
                                 accessCommand.CommandText = DataAccess.ControlTypeName
                                 accessCommand.ExecuteNonQuery()
@@ -767,7 +767,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
                             GridHelper.ShowWarningNotice(String.Empty)
 
-                            StartRefreshAsync(ChekLastId, ChekLastIdKt)
+                            ImportAndPrint(ChekLastId, ChekLastIdKt)
                         Else
                             accessTransaction.Rollback()
                         End If

@@ -225,11 +225,11 @@ Partial Public NotInheritable Class EntryEditForm7
     End Sub
 
     ''' <summary>
-    ''' Pairs SecondItemLookUp and TextEdit6 with SearchLookUpEdit4 and isLastLiterBase2. The flag
+    ''' Pairs SearchLookUpEdit3 and TextEdit6 with SearchLookUpEdit4 and isLastLiterBase2. The flag
     ''' is read at call time, so it reflects the last LoadSecondRecord run.
     ''' </summary>
     Private Sub RecalculateFirst(ByVal sender As Object, ByVal e As EventArgs)
-        Call LoadLookupDetails(SecondItemLookUp, TextEdit6, SearchLookUpEdit4, SecondItemLabel, isLastLiterBase2)
+        Call LoadLookupDetails(SearchLookUpEdit3, TextEdit6, SearchLookUpEdit4, PercentLabel2, isLastLiterBase2)
     End Sub
 
     ''' <summary>
@@ -349,9 +349,9 @@ Partial Public NotInheritable Class EntryEditForm7
     ''' These four controls are shown or hidden together, following GetCheckEdit7.
     ''' </summary>
     Private Sub SetFirstPanelVisible(ByVal isVisible As Boolean)
-        FirstPanelCaption.Visible = isVisible
+        BarcodePrintLabel.Visible = isVisible
         GetLabel12.Visible = isVisible
-        FirstPanelEdit.Visible = isVisible
+        PictureEdit15.Visible = isVisible
         GetPictureEdit14.Visible = isVisible
     End Sub
 
@@ -374,26 +374,26 @@ Partial Public NotInheritable Class EntryEditForm7
     End Sub
 
     ''' <summary>
-    ''' DifferenceEdit is GetTextEdit30 minus GetTextEdit28. For example, 150 and 120 give 30. The
+    ''' CodeEdit is GetTextEdit30 minus GetTextEdit28. For example, 150 and 120 give 30. The
     ''' other three edits mirror those values.
     ''' </summary>
     Private Sub RecalculateDifferences()
         Try
-            ' Must come before the copy into TextEdit8, which reads DifferenceEdit. If the
+            ' Must come before the copy into TextEdit8, which reads CodeEdit. If the
             ' subtraction throws, none of the four edits change and no message is shown.
-            DifferenceEdit.EditValue = GetTextEdit30.EditValue - GetTextEdit28.EditValue
+            CodeEdit.EditValue = GetTextEdit30.EditValue - GetTextEdit28.EditValue
             TextEdit1.EditValue = GetTextEdit30.EditValue
-            TextEdit8.EditValue = DifferenceEdit.EditValue
+            TextEdit8.EditValue = CodeEdit.EditValue
             GetTextEdit40.EditValue = GetTextEdit28.EditValue
         Catch ex As Exception
         End Try
     End Sub
 
     ''' <summary>
-    ''' All of GroupControl2 is enabled or disabled as one block by EnableGroupCheck.
+    ''' All of GroupControl2 is enabled or disabled as one block by GetEnableCheck.
     ''' </summary>
     Private Sub SetEnabledFromCheck(ByVal sender As Object, ByVal e As EventArgs)
-        GroupControl2.Enabled = EnableGroupCheck.Checked
+        GroupControl2.Enabled = GetEnableCheck.Checked
     End Sub
 
     Private Sub OnFirstEditChanged(ByVal sender As Object, ByVal e As EventArgs)
@@ -550,7 +550,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
     Private Sub OpenChildForm11(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim frm As New TextEntryForm(CallerVerifier.GetString2(-1144293231), NoteTextEdit11, 1, String.Empty, Nothing, Nothing)
+            Dim frm As New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextEdit7, 1, String.Empty, Nothing, Nothing)
             MyBase.AddOwnedForm(frm)
             frm.Show()
         Catch ex As Exception
@@ -559,7 +559,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
     Private Sub OpenChildForm12(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim frm As New TextEntryForm(CallerVerifier.GetString2(-1144293231), NoteTextEdit12, 1, String.Empty, Nothing, Nothing)
+            Dim frm As New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextEdit44, 1, String.Empty, Nothing, Nothing)
             MyBase.AddOwnedForm(frm)
             frm.Show()
         Catch ex As Exception

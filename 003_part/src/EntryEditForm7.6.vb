@@ -22,7 +22,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
                 ' Both boxes must be checked for the secondary record. And evaluates both getters,
                 ' unlike AndAlso.
-                If GetCheckEdit126().Checked = True And GetEnableCheck().Checked = True Then
+                If GetEnableCheck().Checked = True And GetEnableCheck().Checked = True Then
                     GetGroupControl5().Text = CallerVerifier.GetString2(-1144346357)
                     Me.Refresh()
                     Dim bcod1 As Boolean = Await DataImporter.RunFormWithOptionsAsync(Me, False, secondaryId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
@@ -40,9 +40,9 @@ Partial Public NotInheritable Class EntryEditForm7
                 ' This call is not awaited and blocks the form, so each status text is repainted
                 ' with Refresh first.
                 ReportContext.PrintJobRunner.Run(Me, primaryId, False, False, True, 0, 0, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
-                GetPictureBox24().Image = ImageResources.GetBitmap1113()
+                PictureEdit15.Image = ImageResources.GetBitmap1113()
                 Me.Refresh()
-                If GetCheckEdit126().Checked = True And GetEnableCheck().Checked = True Then
+                If GetEnableCheck().Checked = True And GetEnableCheck().Checked = True Then
                     GetGroupControl5().Text = CallerVerifier.GetString2(-1144345977)
                     ReportContext.PrintJobRunner.Run(Me, secondaryId, False, False, True, 0, 0, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
                     GetPictureEdit14().Image = ImageResources.GetBitmap1113()

@@ -24,19 +24,19 @@ Partial Public NotInheritable Class EntryEditForm7
     ''' This is created with the form, so the list is never Nothing. It starts empty, not with a
     ''' placeholder entry.
     ''' </summary>
-    Private _idList As New List(Of Integer)
+    Private Selected As New List(Of Integer)
     ''' <summary>
     ''' Starting at String.Empty rather than Nothing lets length and comparison calls work before a
     ''' value is loaded.
     ''' </summary>
-    Private _codeText As String = String.Empty
-    Private _firstId As Integer
-    Private _secondId As Integer
+    Private SelectedText As String = String.Empty
+    Private ChekLastId As Integer
+    Private ChekLastIdKt As Integer
     ''' <summary>
     ''' Byte fields hold only 0 to 255. Assigning a larger Integer throws an OverflowException
     ''' rather than wrapping.
     ''' </summary>
-    Private _firstKind As Byte
+    Private ObjectType As Byte
     ''' <summary>
     ''' An explicit 0 is the same as the default for Integer and Byte. Fields with and without an
     ''' initializer start equal.
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class EntryEditForm7
     Private _customerText As String = String.Empty
     Private _customerId As Integer
     Private _supplierId As Integer
-    Private _secondKind As Byte
+    Private ObjectTypeKt As Byte
     Private _regionId As Integer = 0
     Private _regionKind As Byte = 0
     Private _extraText As String = String.Empty

@@ -1,107 +1,105 @@
 Partial Class GridForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents MainBar As DevExpress.XtraBars.Bar
 
-    Friend WithEvents _mainToolbar As DevExpress.XtraBars.Bar
+    Friend WithEvents SecondBar As DevExpress.XtraBars.Bar
 
-    Friend WithEvents _secondaryToolbar As DevExpress.XtraBars.Bar
+    Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents _dockTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents _dockBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents _dockLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RightDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents _dockRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents AutoCheckItem As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents _itemCheckFirst As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ExportButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonFirst As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ViewCheckItem As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents _itemCheckSecond As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents PrintButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonSecond As DevExpress.XtraBars.BarButtonItem
-
-    Friend WithEvents _itemButtonThird As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AddButton As DevExpress.XtraBars.BarButtonItem
 
     Friend WithEvents _itemCheckThird As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents _staticItemFirst As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents InfoStatic As DevExpress.XtraBars.BarStaticItem
 
-    Friend WithEvents _staticItemSecond As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents HintStatic As DevExpress.XtraBars.BarStaticItem
 
-    Friend WithEvents _staticItemThird As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents CountStatic As DevExpress.XtraBars.BarStaticItem
 
-    Friend WithEvents _staticItemFourth As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents TimeStatic As DevExpress.XtraBars.BarStaticItem
 
     Friend WithEvents _grid As DevExpress.XtraGrid.GridControl
 
     Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
 
-    Friend WithEvents _itemButtonFourth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SortAscButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonFifth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SortDescButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _contextMenu As ContextMenuStrip
+    Friend WithEvents GridMenu As ContextMenuStrip
 
-    Friend WithEvents _menuItemFirst As ToolStripMenuItem
+    Friend WithEvents EditMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemSecond As ToolStripMenuItem
+    Friend WithEvents CloseMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemThird As ToolStripMenuItem
+    Friend WithEvents OpenMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemFourth As ToolStripMenuItem
+    Friend WithEvents DetailMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemFifth As ToolStripMenuItem
+    Friend WithEvents ViewMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuSeparatorOne As ToolStripSeparator
+    Friend WithEvents FirstSeparator As ToolStripSeparator
 
-    Friend WithEvents _itemButtonSixth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents UnsortButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _menuSeparatorTwo As ToolStripSeparator
+    Friend WithEvents SecondSeparator As ToolStripSeparator
 
-    Friend WithEvents _menuItemSixth As ToolStripMenuItem
+    Friend WithEvents GroupByMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _itemButtonSeventh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FilterButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _menuItemSeventh As ToolStripMenuItem
+    Friend WithEvents UndoMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuSeparatorThree As ToolStripSeparator
+    Friend WithEvents ThirdSeparator As ToolStripSeparator
 
-    Friend WithEvents _menuItemEighth As ToolStripMenuItem
+    Friend WithEvents SortMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemNinth As ToolStripMenuItem
+    Friend WithEvents QuickFilterMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemTenth As ToolStripMenuItem
+    Friend WithEvents FilterMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemEleventh As ToolStripMenuItem
+    Friend WithEvents SummaryMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemTwelfth As ToolStripMenuItem
+    Friend WithEvents GroupMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemThirteenth As ToolStripMenuItem
+    Friend WithEvents ColumnsMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemFourteenth As ToolStripMenuItem
+    Friend WithEvents SelectAllMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemFifteenth As ToolStripMenuItem
+    Friend WithEvents ResetMenuItem As ToolStripMenuItem
 
-    Friend WithEvents _menuItemSixteenth As ToolStripMenuItem
+    Friend WithEvents ShowMenuItem As ToolStripMenuItem
 
     Friend WithEvents _itemCheckFourth As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents _itemButtonEighth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CloseButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _subItemMain As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents MenuSubItem As DevExpress.XtraBars.BarSubItem
 
-    Friend WithEvents _itemButtonNinth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents HelpButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonTenth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PreviewButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonEleventh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonTwelfth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _itemButtonThirteenth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents _addItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PasteButton As DevExpress.XtraBars.BarButtonItem
 End Class

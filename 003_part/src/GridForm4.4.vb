@@ -17,7 +17,7 @@ Partial Public NotInheritable Class GridForm4
     Private Sub SaveChanges(_autoSave As Boolean)
         Try
 
-            GetExportButton().Enabled = False
+            ExportButton.Enabled = False
 
             ' _pendingChanges is the same list that CollectAndDeleteSelectedRows fills, so
             ' deletions made since the last load are passed to this save.
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class GridForm4
         Catch
 
         Finally
-            GetExportButton().Enabled = True
+            ExportButton.Enabled = True
         End Try
     End Sub
 

@@ -93,7 +93,7 @@ Partial Public NotInheritable Class GridForm4
     End Sub
     Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' The group panel follows the check item, so both stay in step on every click.
-        DataView.OptionsView.ShowGroupPanel = GetAutoCheckItem().Checked
+        DataView.OptionsView.ShowGroupPanel = AutoCheckItem.Checked
     End Sub
     Private Sub ShowColumnFilterEditor(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' Columns(1) is picked by position in the view's column collection. Adding or removing a

@@ -7,12 +7,12 @@ Partial Public NotInheritable Class GridForm4
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents _editItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _itemButtonSixteenth As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _itemButtonSeventeenth As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _exportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EditItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SortButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExportItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _itemButtonNineteenth As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _contextMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FooterMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _itemButtonTwentieth As DevExpress.XtraBars.BarButtonItem
 
     Private _lookUpEditor As DevExpress.XtraEditors.LookUpEdit
