@@ -121,7 +121,7 @@ Partial Public NotInheritable Class EntryForm2
             GridHelper.LoadLookUpValue(Me.TypeLookUp, CallerVerifier.GetString2(-1143395218))
             GridHelper.LoadLookUpValue(Me.CategoryLookUp, CallerVerifier.GetString2(-1143395202))
 
-            GridHelper.LoadCheckEditValue(Me.OptionCheckEdit, CallerVerifier.GetString2(-1143395285))
+            GridHelper.LoadCheckEditValue(Me.EnableCheckBox, CallerVerifier.GetString2(-1143395285))
             Me.NameTextEdit.Text = CStr(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143395278), String.Empty))
 
             PopulateFromText(CStr(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143394865), String.Empty)))
@@ -191,9 +191,9 @@ Partial Public NotInheritable Class EntryForm2
 
     Private Sub RefreshGridIfEnabled(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            ' Refreshing is skipped while FilterButton is disabled. Finally still re-enables
+            ' Refreshing is skipped while ImportButton is disabled. Finally still re-enables
             ' ExportButton on that path.
-            If Me.FilterButton.Enabled = False Then Exit Sub
+            If Me.ImportButton.Enabled = False Then Exit Sub
             Me.ExportButton.Enabled = False
             LoadFiles()
         Catch

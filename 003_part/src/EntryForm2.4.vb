@@ -72,7 +72,7 @@ Partial Public NotInheritable Class EntryForm2
                 wst_ln = rdng_srce.ReadLine()
 
                 rdng_srce.Close()
-                FirstLineLabel.Text = wst_ln
+                TotalLabel.Text = wst_ln
                 If wst_ln IsNot Nothing AndAlso wst_ln.Length > 0 Then
                     pplList = wst_ln.Split(";"c)
                     ' A line with fewer than four fields is rejected before any field is mapped.
@@ -332,7 +332,7 @@ Partial Public NotInheritable Class EntryForm2
     ''' <summary>
     ''' This returns 0 on every failure: a missing file, a short or empty line, an unmapped or blank
     ''' field 11, or an exception. The alert paths that have no Return also end with the default 0.
-    ''' As a side effect, it overwrites pplList and FirstLineLabel.
+    ''' As a side effect, it overwrites pplList and TotalLabel.
     ''' </summary>
     Private Function ReadFileValue(flp As String) As Decimal
         Try
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class EntryForm2
                 Dim wst_ln As String
                 wst_ln = rdng_srce.ReadLine()
                 rdng_srce.Close()
-                FirstLineLabel.Text = wst_ln
+                TotalLabel.Text = wst_ln
                 If wst_ln IsNot Nothing AndAlso wst_ln.Length > 0 Then
                     pplList = wst_ln.Split(";"c)
                     If pplList.Length >= 4 Then

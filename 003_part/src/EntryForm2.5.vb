@@ -83,13 +83,13 @@ Partial Public NotInheritable Class EntryForm2
     ''' AutoSaveCheck.
     ''' </summary>
     Private Sub SetControlsVisible(ByVal visible As Boolean)
-        OptionsLabel.Visible = visible
+        AlertLabel.Visible = visible
         WarningLabel.Visible = visible
         KeyGrid.Visible = visible
         InfoLabel.Visible = visible
         IntervalSpin.Visible = visible
         LimitSpin.Visible = visible
-        LimitLabel.Visible = visible
+        VersionLabel.Visible = visible
     End Sub
 
 
@@ -125,12 +125,12 @@ Partial Public NotInheritable Class EntryForm2
     Private Function ValidateInput() As Boolean
         Try
 
-            If GridHelper.ValidateSearchLookUpEdit(Me.RegionLookUp, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(Me.RegionLookUp, String.Empty, False, False) = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143392660)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
                 Return False
             End If
 
-            If GridHelper.ValidateSearchLookUpEdit(Me.StatusLookUp, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(Me.StatusLookUp, String.Empty, False, False) = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143392311)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
                 Return False
             End If
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class EntryForm2
                 Return False
             End If
 
-            If GridHelper.ValidateSearchLookUpEdit(Me.TypeLookUp, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(Me.TypeLookUp, String.Empty, False, False) = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144340721)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
                 Return False
             End If

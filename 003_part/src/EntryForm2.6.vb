@@ -6,7 +6,7 @@ Partial Public NotInheritable Class EntryForm2
     Inherits XtraForm
 
     Private Sub SaveEntries_Click(sender As Object, e As EventArgs)
-        Me.SaveButton.Enabled = False
+        Me.ImportButton.Enabled = False
         Try
             Dim sequenceNumber As Integer
 
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class EntryForm2
                         sequenceNumber = 0
                     End If
                     Dim linkedText As String
-                    If Me.OptionCheckEdit.Checked = True Then
+                    If Me.EnableCheckBox.Checked = True Then
                         _selectedCustomerCode = CallerVerifier.GetString2(-1143390634) & Me.RegionLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = _selectedCustomerCode
                         Dim linkedId As Integer = command.ExecuteScalar
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class EntryForm2
                         _selectedCustomerCode = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & _newEntryId.ToString
                         command.CommandText = _selectedCustomerCode
                         command.ExecuteNonQuery()
-                        If Me.OptionCheckEdit.Checked Then
+                        If Me.EnableCheckBox.Checked Then
                             If linkedText <> CallerVerifier.GetString2(-1144224437) Then
                                 _selectedCustomerCode = CallerVerifier.GetString2(-1143406328) & _newEntryId.ToString
                                 command.CommandText = _selectedCustomerCode
@@ -267,7 +267,7 @@ Partial Public NotInheritable Class EntryForm2
                             _lastQuery = String.Empty
                             sequenceNumber = 0
                         End If
-                        If Me.OptionCheckEdit.Checked = True Then
+                        If Me.EnableCheckBox.Checked = True Then
                             _selectedCustomerCode = CallerVerifier.GetString2(-1143405903) & Me.StatusLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             command.CommandText = _selectedCustomerCode
                             Dim nextLinkedId As Integer = command.ExecuteScalar
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class EntryForm2
                             _selectedCustomerCode = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & _newEntryId.ToString
                             command.CommandText = _selectedCustomerCode
                             command.ExecuteNonQuery()
-                            If Me.OptionCheckEdit.Checked Then
+                            If Me.EnableCheckBox.Checked Then
                                 If linkedText <> CallerVerifier.GetString2(-1144224437) Then
                                     _selectedCustomerCode = CallerVerifier.GetString2(-1143406328) & _newEntryId.ToString
                                     command.CommandText = _selectedCustomerCode
@@ -475,7 +475,7 @@ Partial Public NotInheritable Class EntryForm2
                         sequenceNumber = 0
                     End If
                     Dim linkedText As String
-                    If Me.OptionCheckEdit.Checked = True Then
+                    If Me.EnableCheckBox.Checked = True Then
                         _selectedCustomerCode = CallerVerifier.GetString2(-1143405704) & Me.RegionLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = _selectedCustomerCode
                         Dim linkedId As Integer = command.ExecuteScalar
@@ -574,7 +574,7 @@ Partial Public NotInheritable Class EntryForm2
                         _selectedCustomerCode = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & _newEntryId.ToString
                         command.CommandText = _selectedCustomerCode
                         command.ExecuteNonQuery()
-                        If Me.OptionCheckEdit.Checked Then
+                        If Me.EnableCheckBox.Checked Then
                             If linkedText <> CallerVerifier.GetString2(-1144224437) Then
                                 _selectedCustomerCode = CallerVerifier.GetString2(-1143406328) & _newEntryId.ToString
                                 command.CommandText = _selectedCustomerCode
@@ -629,7 +629,7 @@ Partial Public NotInheritable Class EntryForm2
                             _lastQuery = String.Empty
                             sequenceNumber = 0
                         End If
-                        If Me.OptionCheckEdit.Checked = True Then
+                        If Me.EnableCheckBox.Checked = True Then
                             _selectedCustomerCode = CallerVerifier.GetString2(-1143405704) & Me.StatusLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             command.CommandText = _selectedCustomerCode
                             Dim nextLinkedId As Integer = command.ExecuteScalar
@@ -716,7 +716,7 @@ Partial Public NotInheritable Class EntryForm2
                             _selectedCustomerCode = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & _newEntryId.ToString
                             command.CommandText = _selectedCustomerCode
                             command.ExecuteNonQuery()
-                            If Me.OptionCheckEdit.Checked Then
+                            If Me.EnableCheckBox.Checked Then
                                 If linkedText <> CallerVerifier.GetString2(-1144224437) Then
                                     _selectedCustomerCode = CallerVerifier.GetString2(-1143406328) & _newEntryId.ToString
                                     command.CommandText = _selectedCustomerCode
@@ -805,7 +805,7 @@ Partial Public NotInheritable Class EntryForm2
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            Me.SaveButton.Enabled = True
+            Me.ImportButton.Enabled = True
         End Try
     End Sub
 End Class

@@ -18,13 +18,13 @@ Partial Public NotInheritable Class EntryForm2
     ''' <summary>
     ''' Starts at 0, which is also the first row's index.
     ''' </summary>
-    Private _currentRowIndex As Integer
-    Private _lastRowIndex As Integer
-    Private _selectedRowIndexes As New List(Of Integer)
+    Private _newEntryId As Integer
+    Private _accountId As Integer
+    Private _savedIds As New List(Of Integer)
     ''' <summary>
     ''' Starts empty, while _sortText starts as Nothing and must be checked before use.
     ''' </summary>
-    Private _filterText As String = String.Empty
+    Private _savedIdsText As String = String.Empty
     Private _sortText As String
     Private _columnNames As String()
     Private _lookUpRepository As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
