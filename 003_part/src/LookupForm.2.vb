@@ -70,7 +70,7 @@ Partial Public NotInheritable Class LookupForm
             End If
             Me.Cursor = Cursors.WaitCursor
 
-            _columnLists = DataAccess2.GetTableSchema(_tableName)
+            _columnLists = DataAccess2.GetTableSchema(_baseText)
             If _columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class LookupForm
                 SaveButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
                 MainMenuBar.Visible = True
                 ' The select statement must exist before RefreshRows, which reads through it.
-                _selectSql = SqlClauseBuilder.BuildArrayValueList(_tableName, _columnLists.Fields, True)
+                _selectSql = SqlClauseBuilder.BuildArrayValueList(_baseText, _columnLists.Fields, True)
                 RefreshRows(_currentIndex)
             End If
         Catch ex As Exception
@@ -118,9 +118,9 @@ Partial Public NotInheritable Class LookupForm
             ExtraField8.EditValue = String.Empty
             TaxField.EditValue = CDbl(0)
             ExtraField7.EditValue = String.Empty
-            ExtraAmountField1.EditValue = CDbl(0)
+            TotalField.EditValue = CDbl(0)
             ExtraField6.EditValue = String.Empty
-            ExtraAmountField2.EditValue = CDbl(0)
+            AmountField.EditValue = CDbl(0)
             ExtraField5.EditValue = String.Empty
             RefField.EditValue = String.Empty
             ExtraField4.EditValue = String.Empty
@@ -176,7 +176,7 @@ Partial Public NotInheritable Class LookupForm
             If ValidateInput() = False Then Exit Sub
 
             If _allowEdit Then
-                _sql = CStr(DataAccess2.BuildSaveSql(Me, _tableName, _keyField, _columnLists, _controls, Nothing, Nothing, String.Empty, String.Empty))
+                _sql = CStr(DataAccess2.BuildSaveSql(Me, _baseText, _keyField, _columnLists, _controls, Nothing, Nothing, String.Empty, String.Empty))
                 ' An empty statement means nothing could be built to save, so the user is warned
                 ' and nothing runs.
                 If _sql = String.Empty Then
@@ -187,15 +187,15 @@ Partial Public NotInheritable Class LookupForm
                 ' focused on that row only then.
                 Dim id As Integer = DataAccess2.ExecuteScalarInTransaction(_sql, True)
                 If id > 0 Then
-                    DataAccess2.BindGridFromCode(_grid, _gridQuery)
+                    DataAccess2.BindGridFromCode(_gridControl, _filterText)
                     GridHelper.FocusRowByValue(_gridView, CStr(id), _columnName)
                 End If
             Else
                 ' Updates the record whose key is _currentIndex, then reloads the grid and focuses
                 ' the same key so the user stays on the edited row.
-                _sql = CStr(DataAccess2.BuildUpdateSql(Me, _tableName, _keyField, _columnLists, _controls, _currentIndex, Nothing, Nothing, String.Empty, False, String.Empty))
+                _sql = CStr(DataAccess2.BuildUpdateSql(Me, _baseText, _keyField, _columnLists, _controls, _currentIndex, Nothing, Nothing, String.Empty, False, String.Empty))
                 DataAccess2.ExecuteNonQueryTransacted(_sql)
-                DataAccess2.BindGridFromCode(_grid, _gridQuery)
+                DataAccess2.BindGridFromCode(_gridControl, _filterText)
                 GridHelper.FocusRowByValue(_gridView, CStr(_currentIndex), _columnName)
             End If
         Catch ex As Exception

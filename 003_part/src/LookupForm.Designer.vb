@@ -81,4 +81,52 @@ Partial Class LookupForm
     Friend WithEvents ExtraField20 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ExtraCaption9 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ExtraField21 As DevExpress.XtraEditors.TextEdit
+
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, the
+    ' bar items on the first bar, tab pages and grid views in their controls, the rest in one
+    ' scrolling panel.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.ToolbarManager = New DevExpress.XtraBars.BarManager(Me._components)
+        Me.MainMenuBar = New DevExpress.XtraBars.Bar()
+        Me.SaveButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.NotesMemo = New DevExpress.XtraEditors.MemoExEdit()
+        Me.DueDateField = New DevExpress.XtraEditors.DateEdit()
+        Me.TitleField = New DevExpress.XtraEditors.TextEdit()
+        Me.CodeField = New DevExpress.XtraEditors.TextEdit()
+        Me.OwnerField = New DevExpress.XtraEditors.TextEdit()
+        Me.RefField = New DevExpress.XtraEditors.TextEdit()
+        Me.AmountField = New DevExpress.XtraEditors.TextEdit()
+        Me.TotalField = New DevExpress.XtraEditors.TextEdit()
+        Me.TaxField = New DevExpress.XtraEditors.TextEdit()
+        Me.DiscountField = New DevExpress.XtraEditors.TextEdit()
+        Me.NetField = New DevExpress.XtraEditors.TextEdit()
+        Me.NoteField = New DevExpress.XtraEditors.TextEdit()
+        Me.RefNoteField = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField1 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField2 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField3 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField4 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField5 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField6 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField7 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField8 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField9 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField10 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraField11 = New DevExpress.XtraEditors.TextEdit()
+        Me.ToolbarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.MainMenuBar})
+        Me.ToolbarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButton})
+        Me.MainMenuBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButton})
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.NotesMemo, Me.DueDateField, Me.TitleField, Me.CodeField, Me.OwnerField, Me.RefField,
+            Me.AmountField, Me.TotalField, Me.TaxField, Me.DiscountField, Me.NetField, Me.NoteField,
+            Me.RefNoteField, Me.ExtraField1, Me.ExtraField2, Me.ExtraField3, Me.ExtraField4, Me.ExtraField5,
+            Me.ExtraField6, Me.ExtraField7, Me.ExtraField8, Me.ExtraField9, Me.ExtraField10, Me.ExtraField11})
+        Me.Controls.Add(layout)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.ToolbarManager.Form = Me
+    End Sub
 End Class
