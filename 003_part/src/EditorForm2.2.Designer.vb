@@ -1,58 +1,58 @@
 Partial NotInheritable Class EditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents searchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents SearchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents gridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents groupControl6 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents spinEdit4 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEdit_MeretSzelesseg As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label4 As Label
-    Friend WithEvents checkEdit8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents EnabledCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents groupControl7 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents textEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NameText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl23 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl24 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl25 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents groupControl8 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents labelControl26 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RecipientText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl28 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents groupControl9 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents labelControl29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl30 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ZipText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ListLookUp1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl32 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents textEdit18 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AltPriorityLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ReplyText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl33 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FaxText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents PriorityLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl35 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit20 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CopyText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl36 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit21 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BccText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl37 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents checkEdit9 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents groupControl10 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents checkEdit10 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents labelControl38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ListLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents tabPage8 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents labelControl39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents AltCountryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents groupControl11 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents spinEdit5 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SpinEdit_TamPont1 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label5 As Label
     Friend WithEvents groupControl12 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents label6 As Label
-    Friend WithEvents spinEdit6 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents RemarksText As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label7 As Label
-    Friend WithEvents textEdit22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit_FajlElerese As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents spinEdit7 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents NoteText As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label8 As Label
     Friend WithEvents textEdit23 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl41 As DevExpress.XtraEditors.LabelControl
@@ -73,13 +73,15 @@ Partial NotInheritable Class EditorForm2
     Friend WithEvents textEdit30 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl48 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl49 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents AltStateLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents barButtonItem3 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barButtonItem4 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents groupControl15 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents simpleButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents lookUpEdit14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CountryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl50 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl51 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarCheckItem_HC As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarEditItem_Eszkoz As DevExpress.XtraBars.BarEditItem
 End Class

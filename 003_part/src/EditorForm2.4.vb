@@ -67,7 +67,7 @@ Partial Public NotInheritable Class EditorForm2
             If ValidateInputs() = False Then Exit Sub
 
             Dim _cmd As New List(Of String)
-            _cmd.Add(DataAccess2.BuildSaveSql(Me, ReportCode, ReportFormat, Options, _controls, SelectedId, Nothing, Nothing, String.Empty, False, String.Empty))
+            _cmd.Add(DataAccess2.BuildUpdateSql(Me, ReportCode, ReportFormat, Options, _controls, SelectedId, Nothing, Nothing, String.Empty, False, String.Empty))
             ' ModeIndex holds the edition value the form was opened with, so the edition statement
             ' is added only when the selection differs from it.
             If ModeIndex <> BarEditItem_Eszkoz.EditValue Then
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class EditorForm2
     Private Sub HideFirstColumn(sender As Object, e As EventArgs)
         Try
             ' Errors are ignored, for example when the view has no columns yet.
-            DateEdit_FajlFeltoltve.Properties.View.Columns(0).Visible = False
+            SearchLookUp1.Properties.View.Columns(0).Visible = False
         Catch ex1 As Exception
         End Try
     End Sub

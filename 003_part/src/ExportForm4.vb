@@ -108,7 +108,7 @@ Public NotInheritable Class ExportForm4
 
             Dim lisT As List(Of String) = New List(Of String)
 
-            lisT.Add(DataAccess2.BuildSaveSql(Me, parCod, parCaricatoDa, parStrutturaProgramma, parSchedeReportCaricate, parIdReportCaricate, Nothing, Nothing, String.Empty, False, String.Empty))
+            lisT.Add(DataAccess2.BuildUpdateSql(Me, parCod, parCaricatoDa, parStrutturaProgramma, parSchedeReportCaricate, parIdReportCaricate, Nothing, Nothing, String.Empty, False, String.Empty))
 
             If DataAccess2.RunScriptsWithProgressAndSql(Me, lisT, 30, Nothing, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
 

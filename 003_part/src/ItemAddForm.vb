@@ -302,7 +302,7 @@ Public Class ItemAddForm
           GridHelper.FocusRowByValue(m_GridView, CStr(newId), m_IdColumn)
         End If
       Else
-        m_SaveSql = CStr(DataAccess2.BuildSaveSql(Me, m_TableName, m_KeyField, m_Columns, m_Controls, m_RecordId, Nothing, Nothing, String.Empty, False, String.Empty))
+        m_SaveSql = CStr(DataAccess2.BuildUpdateSql(Me, m_TableName, m_KeyField, m_Columns, m_Controls, m_RecordId, Nothing, Nothing, String.Empty, False, String.Empty))
         DataAccess2.ExecuteNonQueryTransacted(m_SaveSql)
         DataAccess2.BindGridFromCode(m_GridControl, m_GridQuery)
         GridHelper.FocusRowByValue(m_GridView, CStr(m_RecordId), m_IdColumn)
