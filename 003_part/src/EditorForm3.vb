@@ -7,24 +7,24 @@ Partial Public NotInheritable Class EditorForm3
 
     Friend WithEvents NotesSubjectLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NotesBodyLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesAuthorEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox68 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesAuthorLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesDateEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents NotesTimeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox70 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox72 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesTimeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesSourceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit18 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesSourceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NotesGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents NotesBodyMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents NotesRefEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Memo12 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents TextEdit19 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesRefLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesVersionEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit21 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesVersionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesStatusEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit23 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesStatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesPriorityEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit25 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesPriorityLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents NotesCategoryEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit59 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesCategoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NotesSaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents NotesCancelButton As DevExpress.XtraEditors.SimpleButton
@@ -33,37 +33,37 @@ Partial Public NotInheritable Class EditorForm3
     Friend WithEvents OptionsTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents OptionsApplyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents OptionsEnabledCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ActiveCheck As DevExpress.XtraEditors.CheckEdit
     ''' <summary>
     ''' This is a standard Windows Forms Label, not a DevExpress LabelControl like its neighbours.
     ''' DevExpress skin and LookAndFeel settings do not style it.
     ''' </summary>
     Friend WithEvents OptionsEnabledLabel As System.Windows.Forms.Label
-    Friend WithEvents OptionsModeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TypeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents OptionsModeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents OptionsResetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents OptionsAdvancedGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents OptionsFirstCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents OptionsSecondCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents OptionsThirdCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckBox30 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckBox36 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckBox38 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents OptionsLimitsGroup As DevExpress.XtraEditors.GroupControl
     ''' <summary>
     ''' This is also a standard Windows Forms Label, so it is likewise left out of DevExpress
     ''' skinning.
     ''' </summary>
     Friend WithEvents OptionsLimitLabel As System.Windows.Forms.Label
-    Friend WithEvents OptionsLimitSpin As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents OptionsNotesMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents OptionsPrefixEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DaysBeforeEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Memo42 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents TextEdit63 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OptionsPrefixLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OptionsSuffixEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit65 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OptionsSuffixLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OptionsFormatEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit79 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OptionsFormatLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OptionsPathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ZipText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OptionsPathLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SummaryGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents SummaryTotalEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtUserName As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SummaryTotalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SummaryCountEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SummaryCountLabel As DevExpress.XtraEditors.LabelControl
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class EditorForm3
     Friend WithEvents SummaryRegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SummaryFirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SummarySecondButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SummaryCommentMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents Memo76 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents SummaryCommentLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SummaryWebLink As DevExpress.XtraEditors.HyperLinkEdit
     Friend WithEvents ContactTab As DevExpress.XtraTab.XtraTabPage
@@ -139,14 +139,14 @@ Partial Public NotInheritable Class EditorForm3
     Friend WithEvents ContactSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents ContactGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ContactSpinLabel As System.Windows.Forms.Label
-    Friend WithEvents ContactSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents PaymentCheckAmountEdit As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents ContactFindButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ContactComboLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ContactComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents VehicleNumberCombo As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents ContactLastEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ContactLastLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents FooterAgreeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CommentsSendCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents FooterAgreeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterNoteEdit As DevExpress.XtraEditors.TextEdit
 

@@ -81,7 +81,7 @@ Public NotInheritable Class ExportForm
 
             Dim kayitidlist As New List(Of String)
 
-            kayitidlist.Add(CStr(DataAccess2.BuildSaveScript(Me, Me.yedekkayitid, Me.domain, Me.yedekkayit, uyaripaneli, Me.tepkimetipi, Nothing, Nothing, String.Empty, False, String.Empty)))
+            kayitidlist.Add(CStr(DataAccess2.BuildUpdateSql(Me, Me.yedekkayitid, Me.domain, Me.yedekkayit, uyaripaneli, Me.tepkimetipi, Nothing, Nothing, String.Empty, False, String.Empty)))
 
             If DataAccess2.RunScriptsWithProgressAndSql(Me, kayitidlist, 30, Nothing, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                 ' A missing setting falls back to False, so the notice appears only when the
