@@ -47,10 +47,10 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub HighlightIfZeroOne(sender As Object, e As EventArgs)
 
-        If GetTextEdit33.EditValue = 0 Then
-            GetTextEdit33.ForeColor = Color.Red
+        If TextEdit33.EditValue = 0 Then
+            TextEdit33.ForeColor = Color.Red
         Else
-            GetTextEdit33.ForeColor = Color.Black
+            TextEdit33.ForeColor = Color.Black
         End If
         RecalculateTotal()
     End Sub
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
     Private Sub RecalculateTotal()
         Try
-            ZoneEdit.EditValue = Convert.ToDecimal(GetTextEdit33.EditValue) + Convert.ToDecimal(CodeEdit.EditValue) + Convert.ToDecimal(ThirdAmountEdit.EditValue)
+            ZoneEdit.EditValue = Convert.ToDecimal(TextEdit33.EditValue) + Convert.ToDecimal(CodeEdit.EditValue) + Convert.ToDecimal(ThirdAmountEdit.EditValue)
         Catch
 
         End Try
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
 
 
-            BranchContactEdit.EditValue = GetNoteTextBox.EditValue + GetTextEdit10.EditValue + GetTextEdit06.EditValue + GetTextEdit02.EditValue
+            BranchContactEdit.EditValue = NoteTextBox.EditValue + TextEdit10.EditValue + TextEdit06.EditValue + TextEdit02.EditValue
 
             If _detailsVisible Then
                 RecalculateTotal2()
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
 
 
-            BranchNameEdit.EditValue = GroupTwoFirstEdit.EditValue + GetTextEdit09.EditValue + GetTextEdit05.EditValue + GetReferenceCodeTextBox.EditValue
+            BranchNameEdit.EditValue = GroupTwoFirstEdit.EditValue + TextEdit09.EditValue + TextEdit05.EditValue + ReferenceCodeTextBox.EditValue
 
         Catch ex As Exception
             BranchNameEdit.EditValue = 0
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
 
 
-            BranchCodeEdit.EditValue = GetReferenceTextBox.EditValue + GetTextEdit08.EditValue + GetTextEdit04.EditValue + GetExtraTextBox.EditValue
+            BranchCodeEdit.EditValue = ReferenceTextBox.EditValue + TextEdit08.EditValue + TextEdit04.EditValue + ExtraTextBox.EditValue
 
         Catch ex As Exception
             BranchCodeEdit.EditValue = 0
@@ -204,10 +204,10 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             If _rowIndex = 0 Then Return
             Dim SQLList = New List(Of String)
-            AppendLineSql(GetUnitLookUp, GetOwnerLookUp, GetInputTextBox08, SQLList)
-            AppendLineSql(GetLookUpEdit06, GetLookUpEdit05, GetInputTextBox07, SQLList)
-            AppendLineSql(GetLookUpEdit04, GetLookUpEdit03, GetInputTextBox06, SQLList)
-            AppendLineSql(GetLookUpEdit02, FourthLineLookUp, GetInputTextBox05, SQLList)
+            AppendLineSql(UnitLookUp, OwnerLookUp, InputTextBox08, SQLList)
+            AppendLineSql(LookUpEdit06, LookUpEdit05, InputTextBox07, SQLList)
+            AppendLineSql(LookUpEdit04, LookUpEdit03, InputTextBox06, SQLList)
+            AppendLineSql(LookUpEdit02, FourthLineLookUp, InputTextBox05, SQLList)
             DataAccess2.RunScriptsWithProgressAndSql(Me, SQLList, 30, Nothing, 4, False, Nothing, String.Empty, Nothing, True, CallerVerifier.GetString2(-1143389497))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143389542) + ex.Message.ToString, 10000)
@@ -245,41 +245,41 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             If ValidateRequiredInputs() = False Then Return False
             Dim sql As String = CallerVerifier.GetString2(-1143388940)
-            sql += CallerVerifier.GetString2(-1143388969) & AppHelper.GetLookUpValueOrNull(GetTypeLookUp, False) & CallerVerifier.GetString2(-1144101247)
-            sql += CallerVerifier.GetString2(-1143388998) & AppHelper.GetLookUpValueOrNull(GetStatusLookUp, False) & CallerVerifier.GetString2(-1144101247)
-            sql += CallerVerifier.GetString2(-1143389044) & AppHelper.GetLookUpValueOrNull(GetCategoryLookUp, False) & CallerVerifier.GetString2(-1144101247)
-            sql += CallerVerifier.GetString2(-1143389035) & AppHelper.GetLookUpQuoted(GetChannelLookUp, True)
-            sql += CallerVerifier.GetString2(-1143389081) & AppHelper.GetLookUpQuoted(GetRegionLookUp, True)
+            sql += CallerVerifier.GetString2(-1143388969) & AppHelper.GetLookUpValueOrNull(TypeLookUp, False) & CallerVerifier.GetString2(-1144101247)
+            sql += CallerVerifier.GetString2(-1143388998) & AppHelper.GetLookUpValueOrNull(StatusLookUp, False) & CallerVerifier.GetString2(-1144101247)
+            sql += CallerVerifier.GetString2(-1143389044) & AppHelper.GetLookUpValueOrNull(CategoryLookUp, False) & CallerVerifier.GetString2(-1144101247)
+            sql += CallerVerifier.GetString2(-1143389035) & AppHelper.GetLookUpQuoted(ChannelLookUp, True)
+            sql += CallerVerifier.GetString2(-1143389081) & AppHelper.GetLookUpQuoted(RegionLookUp, True)
             sql += CallerVerifier.GetString2(-1143389066) & AppHelper.BuildTextLiteral(FirstGroupOptionEdit, True, False)
-            sql += CallerVerifier.GetString2(-1143389116) & AppHelper.GetLookUpQuoted(GetUnitLookUp, True)
-            sql += CallerVerifier.GetString2(-1143389138) & AppHelper.GetLookUpQuoted(GetOwnerLookUp, True)
-            sql += CallerVerifier.GetString2(-1143389123) & AppHelper.GetValidatedText(GetNoteTextBox, True)
+            sql += CallerVerifier.GetString2(-1143389116) & AppHelper.GetLookUpQuoted(UnitLookUp, True)
+            sql += CallerVerifier.GetString2(-1143389138) & AppHelper.GetLookUpQuoted(OwnerLookUp, True)
+            sql += CallerVerifier.GetString2(-1143389123) & AppHelper.GetValidatedText(NoteTextBox, True)
             sql += CallerVerifier.GetString2(-1143389183) & AppHelper.GetValidatedText(GroupTwoFirstEdit, True)
 
 
-            sql += CallerVerifier.GetString2(-1143388693) & AppHelper.GetValidatedText(GetReferenceTextBox, True)
-            sql += CallerVerifier.GetString2(-1143388685) & AppHelper.BuildTextLiteral(GetTextEdit11, True, False)
-            sql += CallerVerifier.GetString2(-1143388735) & AppHelper.GetLookUpQuoted(GetLookUpEdit06, True)
-            sql += CallerVerifier.GetString2(-1143388757) & AppHelper.GetLookUpQuoted(GetLookUpEdit05, True)
-            sql += CallerVerifier.GetString2(-1143388742) & AppHelper.GetValidatedText(GetTextEdit10, True)
-            sql += CallerVerifier.GetString2(-1143388786) & AppHelper.GetValidatedText(GetTextEdit09, True)
-            sql += CallerVerifier.GetString2(-1143388784) & AppHelper.GetValidatedText(GetTextEdit08, True)
+            sql += CallerVerifier.GetString2(-1143388693) & AppHelper.GetValidatedText(ReferenceTextBox, True)
+            sql += CallerVerifier.GetString2(-1143388685) & AppHelper.BuildTextLiteral(TextEdit11, True, False)
+            sql += CallerVerifier.GetString2(-1143388735) & AppHelper.GetLookUpQuoted(LookUpEdit06, True)
+            sql += CallerVerifier.GetString2(-1143388757) & AppHelper.GetLookUpQuoted(LookUpEdit05, True)
+            sql += CallerVerifier.GetString2(-1143388742) & AppHelper.GetValidatedText(TextEdit10, True)
+            sql += CallerVerifier.GetString2(-1143388786) & AppHelper.GetValidatedText(TextEdit09, True)
+            sql += CallerVerifier.GetString2(-1143388784) & AppHelper.GetValidatedText(TextEdit08, True)
 
-            sql += CallerVerifier.GetString2(-1143388808) & AppHelper.BuildTextLiteral(GetTextEdit07, True, False)
-            sql += CallerVerifier.GetString2(-1143388850) & AppHelper.GetLookUpQuoted(GetLookUpEdit04, True)
-            sql += CallerVerifier.GetString2(-1143388848) & AppHelper.GetLookUpQuoted(GetLookUpEdit03, True)
-            sql += CallerVerifier.GetString2(-1143388889) & AppHelper.GetValidatedText(GetTextEdit06, True)
-            sql += CallerVerifier.GetString2(-1143388917) & AppHelper.GetValidatedText(GetTextEdit05, True)
-            sql += CallerVerifier.GetString2(-1143388899) & AppHelper.GetValidatedText(GetTextEdit04, True)
+            sql += CallerVerifier.GetString2(-1143388808) & AppHelper.BuildTextLiteral(TextEdit07, True, False)
+            sql += CallerVerifier.GetString2(-1143388850) & AppHelper.GetLookUpQuoted(LookUpEdit04, True)
+            sql += CallerVerifier.GetString2(-1143388848) & AppHelper.GetLookUpQuoted(LookUpEdit03, True)
+            sql += CallerVerifier.GetString2(-1143388889) & AppHelper.GetValidatedText(TextEdit06, True)
+            sql += CallerVerifier.GetString2(-1143388917) & AppHelper.GetValidatedText(TextEdit05, True)
+            sql += CallerVerifier.GetString2(-1143388899) & AppHelper.GetValidatedText(TextEdit04, True)
 
 
-            sql += CallerVerifier.GetString2(-1143388443) & AppHelper.BuildTextLiteral(GetTextEdit03, True, False)
-            sql += CallerVerifier.GetString2(-1143388469) & AppHelper.GetLookUpQuoted(GetLookUpEdit02, True)
+            sql += CallerVerifier.GetString2(-1143388443) & AppHelper.BuildTextLiteral(TextEdit03, True, False)
+            sql += CallerVerifier.GetString2(-1143388469) & AppHelper.GetLookUpQuoted(LookUpEdit02, True)
             sql += CallerVerifier.GetString2(-1143388451) & AppHelper.GetLookUpQuoted(FourthLineLookUp, True)
-            sql += CallerVerifier.GetString2(-1143388500) & AppHelper.GetValidatedText(GetTextEdit02, True)
-            sql += CallerVerifier.GetString2(-1143388496) & AppHelper.GetValidatedText(GetReferenceCodeTextBox, True)
-            sql += CallerVerifier.GetString2(-1143388518) & AppHelper.GetValidatedText(GetExtraTextBox, True)
-            sql += CallerVerifier.GetString2(-1143388574) & AppHelper.GetCheckedValueText(GetOptionCheck06, True)
+            sql += CallerVerifier.GetString2(-1143388500) & AppHelper.GetValidatedText(TextEdit02, True)
+            sql += CallerVerifier.GetString2(-1143388496) & AppHelper.GetValidatedText(ReferenceCodeTextBox, True)
+            sql += CallerVerifier.GetString2(-1143388518) & AppHelper.GetValidatedText(ExtraTextBox, True)
+            sql += CallerVerifier.GetString2(-1143388574) & AppHelper.GetCheckedValueText(OptionCheck06, True)
             sql += CallerVerifier.GetString2(-1143388554) & AppHelper.BuildTextLiteral(CommentMemo, True, True)
 
             sql += CallerVerifier.GetString2(-1144077231) & _recordId.ToString()
@@ -299,21 +299,21 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Function ValidateRequiredInputs() As Boolean
         Try
-            If GridHelper.ValidateLookUpEdit(GetStatusLookUp, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, False) = False Then
 
 
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375720)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
 
             End If
-            If GridHelper.ValidateLookUpEdit(GetCategoryLookUp, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False) = False Then
 
 
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375813)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
 
             End If
-            If GridHelper.ValidateLookUpEdit(GetTypeLookUp, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(TypeLookUp, String.Empty, False, False) = False Then
 
 
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375420)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub ValidateIdNumberAndQueue(sender As Object, e As EventArgs)
         Try
-            Dim idNumber As String = PostingService.FormatTimestampedCode(CStr(GetStatusLookUp.EditValue))
+            Dim idNumber As String = PostingService.FormatTimestampedCode(CStr(StatusLookUp.EditValue))
             If Not idNumber.Length = 18 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143434488)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return

@@ -12,13 +12,13 @@ Partial Public NotInheritable Class EntryEditorForm3
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144672727)) Then
                 ' A missing or non-numeric owner selection becomes -1, and that value is passed to
                 ' the form as text.
-                Dim AliszRechnungId As Integer = DataAccess2.ToIntOrDefault(GetOwnerLookUp().EditValue, -1)
+                Dim AliszRechnungId As Integer = DataAccess2.ToIntOrDefault(OwnerLookUp.EditValue, -1)
                 Dim frm As New GridDataForm2(CallerVerifier.GetString2(-1144124964), TranslationModule.Translate(CallerVerifier.GetString2(-1143385801)), CStr(AliszRechnungId), True, True, True, Nothing, Nothing, True)
                 AddOwnedForm(frm)
                 frm.Show()
                 ' LookUpEdit05 is refreshed after the detail form opens, so that lookup reloads
                 ' its values.
-                GridHelper.RefreshLookUpValue(GetLookUpEdit05())
+                GridHelper.RefreshLookUpValue(LookUpEdit05)
             End If
         Catch ex As Exception
         End Try
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144863676)) Then
                 ' A missing unit selection becomes -1 in the same way as in OpenFirstDetailForm.
-                Dim AliszRechnungId As Integer = DataAccess2.ToIntOrDefault(GetUnitLookUp().EditValue, -1)
+                Dim AliszRechnungId As Integer = DataAccess2.ToIntOrDefault(UnitLookUp.EditValue, -1)
                 Dim frm As New RecordListForm16(CallerVerifier.GetString2(-1144124964), TranslationModule.Translate(CallerVerifier.GetString2(-1144863709)), CStr(AliszRechnungId), True, True, True, Nothing, Nothing, True)
                 AddOwnedForm(frm)
                 frm.Show()
@@ -65,10 +65,10 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub OpenFirstSelectedRecord(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, CInt(GetProductSearch().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetProductSearch(), CallerVerifier.GetString2(-1144101327), Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, CInt(ProductSearch.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, ProductSearch, CallerVerifier.GetString2(-1144101327), Nothing)
             Else
-                ShowLookUpForm(GetProductSearch())
+                ShowLookUpForm(ProductSearch)
             End If
         Catch ex As Exception
         End Try
@@ -76,10 +76,10 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub OpenSecondSelectedRecord(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, CInt(GetSupplierSearch().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetSupplierSearch(), CallerVerifier.GetString2(-1144101327), Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, CInt(SupplierSearch.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, SupplierSearch, CallerVerifier.GetString2(-1144101327), Nothing)
             Else
-                ShowLookUpForm(GetSupplierSearch())
+                ShowLookUpForm(SupplierSearch)
             End If
         Catch ex As Exception
         End Try
@@ -87,10 +87,10 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub OpenThirdSelectedRecord(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, CInt(GetWarehouseSearch().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetWarehouseSearch(), CallerVerifier.GetString2(-1144101327), Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, CInt(WarehouseSearch.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, WarehouseSearch, CallerVerifier.GetString2(-1144101327), Nothing)
             Else
-                ShowLookUpForm(GetWarehouseSearch())
+                ShowLookUpForm(WarehouseSearch)
             End If
         Catch ex As Exception
         End Try
@@ -98,13 +98,13 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub HandleKeyShortcuts(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
-            If e.KeyCode = Keys.F6 Then OnSelectItemClick(Nothing, Nothing)
-            If e.KeyCode = Keys.F7 Then OnNewItemClick(Nothing, Nothing)
+            If e.KeyCode = Keys.F6 Then SaveAndReloadItem_ItemClick(Nothing, Nothing)
+            If e.KeyCode = Keys.F7 Then PostRecordItemClick(Nothing, Nothing)
             If e.KeyCode = Keys.F8 Then OnRefreshItemClick(Nothing, Nothing)
             ' Alt+Shift+F10 renames toolbar button 09 and sets _captionEdited, which
             ' ShowRecordInfo later passes to the report call.
             If e.KeyCode = Keys.F10 And e.Alt And e.Shift Then
-                GetToolbarButton09().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143385838))
+                ToolbarButton09.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143385838))
                 _captionEdited = True
             End If
         Catch ex As Exception
@@ -120,15 +120,15 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub ShowLookUpForFirstEdit(sender As Object, e As EventArgs)
-        ShowLookUpForm(GetProductSearch())
+        ShowLookUpForm(ProductSearch)
     End Sub
 
     Private Sub ShowLookUpForSecondEdit(sender As Object, e As EventArgs)
-        ShowLookUpForm(GetSupplierSearch())
+        ShowLookUpForm(SupplierSearch)
     End Sub
 
     Private Sub ShowLookUpForThirdEdit(sender As Object, e As EventArgs)
-        ShowLookUpForm(GetWarehouseSearch())
+        ShowLookUpForm(WarehouseSearch)
     End Sub
 
     Private Sub ActivateFirstItem(sender As Object, e As EventArgs)
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     Private Sub OpenDocumentEditor(sender As Object, e As EventArgs)
         Try
             ' The editor opens only for a valid item selection, and only one owned copy is kept.
-            If GridHelper.ValidateLookUpEdit(ItemLookup, String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(ItemLookup, String.Empty, False, False) Then
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143412743)) Then
                     Dim frm As New MainForm8(False, 0, CallerVerifier.GetString2(-1144101327), CInt(ItemLookup.EditValue), Nothing, Nothing, String.Empty)
                     AddOwnedForm(frm)
@@ -169,11 +169,11 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub RefreshByFirstPair(sender As Object, e As EventArgs)
-        HighlightRequiredEdit(GetTextEdit33(), GetTextEdit32())
+        HighlightRequiredEdit(TextEdit33, TextEdit32)
     End Sub
 
     Private Sub RefreshByFirstPairAgain(sender As Object, e As EventArgs)
-        HighlightRequiredEdit(GetTextEdit33(), GetTextEdit32())
+        HighlightRequiredEdit(TextEdit33, TextEdit32)
     End Sub
 
     Private Sub RefreshBySecondPair(sender As Object, e As EventArgs)
@@ -185,11 +185,11 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub RefreshByThirdPairOnChange(sender As Object, e As EventArgs)
-        HighlightRequiredEdit(GetReferenceValueEdit(), ReferenceEdit)
+        HighlightRequiredEdit(ReferenceValueEdit, ReferenceEdit)
     End Sub
 
     Private Sub RefreshByThirdPairOnEdit(sender As Object, e As EventArgs)
-        HighlightRequiredEdit(GetReferenceValueEdit(), ReferenceEdit)
+        HighlightRequiredEdit(ReferenceValueEdit, ReferenceEdit)
     End Sub
 
     ''' <summary>
@@ -213,62 +213,62 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub HighlightFromLookupFirst(sender As Object, e As EventArgs)
-        HighlightRequiredEdit(GetNoteTextEdit(), RemarksMemo)
+        HighlightRequiredEdit(NoteTextEdit, RemarksMemo)
     End Sub
 
     Private Sub HighlightFromLookupSecond(sender As Object, e As EventArgs)
-        HighlightRequiredEdit(GetNoteTextEdit(), RemarksMemo)
+        HighlightRequiredEdit(NoteTextEdit, RemarksMemo)
     End Sub
 
     Private Sub SelectAllInFirstEdit(sender As Object, e As EventArgs)
-        GetFirstLineEdit().SelectAll()
+        FirstLineEdit.SelectAll()
     End Sub
 
     Private Sub EmptyHandler(sender As Object, e As EventArgs)
     End Sub
 
     Private Sub SelectAllInEdit01(sender As Object, e As EventArgs)
-        GetTextEdit27().SelectAll()
+        TextEdit27.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit02(sender As Object, e As EventArgs)
-        GetTextEdit29().SelectAll()
+        TextEdit29.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit03(sender As Object, e As EventArgs)
-        GetTextEdit25().SelectAll()
+        TextEdit25.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit04(sender As Object, e As EventArgs)
-        GetTextEdit23().SelectAll()
+        TextEdit23.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit05(sender As Object, e As EventArgs)
-        GetTextEdit21().SelectAll()
+        TextEdit21.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit06(sender As Object, e As EventArgs)
-        GetTextEdit19().SelectAll()
+        TextEdit19.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit07(sender As Object, e As EventArgs)
-        GetTextEdit17().SelectAll()
+        TextEdit17.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit08(sender As Object, e As EventArgs)
-        GetTextEdit15().SelectAll()
+        TextEdit15.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit09(sender As Object, e As EventArgs)
-        GetTextEdit13().SelectAll()
+        TextEdit13.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit10(sender As Object, e As EventArgs)
-        GetNoteTextEdit().SelectAll()
+        NoteTextEdit.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit11(sender As Object, e As EventArgs)
-        GetTextEdit33().SelectAll()
+        TextEdit33.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit12(sender As Object, e As EventArgs)
@@ -276,39 +276,39 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub SelectAllInEdit13(sender As Object, e As EventArgs)
-        GetReferenceValueEdit().SelectAll()
+        ReferenceValueEdit.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit14(sender As Object, e As EventArgs)
-        GetNoteTextBox().SelectAll()
+        NoteTextBox.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit15(sender As Object, e As EventArgs)
-        GetTextEdit10().SelectAll()
+        TextEdit10.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit16(sender As Object, e As EventArgs)
-        GetTextEdit06().SelectAll()
+        TextEdit06.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit17(sender As Object, e As EventArgs)
-        GetTextEdit02().SelectAll()
+        TextEdit02.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit18(sender As Object, e As EventArgs)
-        GetTextEdit11().SelectAll()
+        TextEdit11.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit19(sender As Object, e As EventArgs)
-        GetTextEdit09().SelectAll()
+        TextEdit09.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit20(sender As Object, e As EventArgs)
-        GetTextEdit05().SelectAll()
+        TextEdit05.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit21(sender As Object, e As EventArgs)
-        GetReferenceCodeTextBox().SelectAll()
+        ReferenceCodeTextBox.SelectAll()
     End Sub
 
     ''' <summary>
@@ -353,11 +353,11 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub HighlightTotalsFirst(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetUnitLookUp(), GetOwnerLookUp(), GetInputTextBox08())
+        ComputeLookupKey(UnitLookUp, OwnerLookUp, InputTextBox08)
     End Sub
 
     Private Sub HighlightTotalsSecond(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetUnitLookUp(), GetOwnerLookUp(), GetInputTextBox08())
+        ComputeLookupKey(UnitLookUp, OwnerLookUp, InputTextBox08)
     End Sub
 
     ''' <summary>
@@ -380,31 +380,31 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub RecalcPairFirst(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetLookUpEdit06(), GetLookUpEdit05(), GetInputTextBox07())
+        ComputeLookupKey(LookUpEdit06, LookUpEdit05, InputTextBox07)
     End Sub
 
     Private Sub RecalcPairFirstAgain(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetLookUpEdit06(), GetLookUpEdit05(), GetInputTextBox07())
+        ComputeLookupKey(LookUpEdit06, LookUpEdit05, InputTextBox07)
     End Sub
 
     Private Sub RecalcPairSecond(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetLookUpEdit04(), GetLookUpEdit03(), GetInputTextBox06())
+        ComputeLookupKey(LookUpEdit04, LookUpEdit03, InputTextBox06)
     End Sub
 
     Private Sub RecalcPairSecondAgain(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetLookUpEdit04(), GetLookUpEdit03(), GetInputTextBox06())
+        ComputeLookupKey(LookUpEdit04, LookUpEdit03, InputTextBox06)
     End Sub
 
     Private Sub RecalcPairThird(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetLookUpEdit02(), GetLookUpEdit01(), GetInputTextBox05())
+        ComputeLookupKey(LookUpEdit02, LookUpEdit01, InputTextBox05)
     End Sub
 
     Private Sub RecalcPairThirdAgain(sender As Object, e As EventArgs)
-        ComputeLookupKey(GetLookUpEdit02(), GetLookUpEdit01(), GetInputTextBox05())
+        ComputeLookupKey(LookUpEdit02, LookUpEdit01, InputTextBox05)
     End Sub
 
     Private Sub RecalcRowFromFirstEdit(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetFirstLineEdit())
+        RecalcRowFromEdit(FirstLineEdit)
     End Sub
 
     ''' <summary>
@@ -416,14 +416,14 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             If Not _detailsVisible Then Exit Sub
             If edit.Tag = _activeLineNumber Then
-                If Not GridHelper.ValidateLookUpEdit(GetLookUpEdit06(), String.Empty, False, False) Then
+                If Not GridHelper.ValidateLookUpEdit(LookUpEdit06, String.Empty, False, False) Then
                     ' When NoteTextBox is positive, the edit value is divided by it, so 100 over 4
                     ' gives 25. A zero or negative value copies the edit value unchanged, which
                     ' avoids dividing by zero.
-                    If GetNoteTextBox().EditValue > 0 Then
-                        GetInputTextBox08().EditValue = edit.EditValue / GetNoteTextBox().EditValue
+                    If NoteTextBox.EditValue > 0 Then
+                        InputTextBox08.EditValue = edit.EditValue / NoteTextBox.EditValue
                     Else
-                        GetInputTextBox08().EditValue = edit.EditValue
+                        InputTextBox08.EditValue = edit.EditValue
                     End If
                 End If
             End If
@@ -433,39 +433,39 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub RecalcRowFromEdit01(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit27())
+        RecalcRowFromEdit(TextEdit27)
     End Sub
 
     Private Sub RecalcRowFromEdit02(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit29())
+        RecalcRowFromEdit(TextEdit29)
     End Sub
 
     Private Sub RecalcRowFromEdit03(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit25())
+        RecalcRowFromEdit(TextEdit25)
     End Sub
 
     Private Sub RecalcRowFromEdit04(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit23())
+        RecalcRowFromEdit(TextEdit23)
     End Sub
 
     Private Sub RecalcRowFromEdit05(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit21())
+        RecalcRowFromEdit(TextEdit21)
     End Sub
 
     Private Sub RecalcRowFromEdit06(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit19())
+        RecalcRowFromEdit(TextEdit19)
     End Sub
 
     Private Sub RecalcRowFromEdit07(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit17())
+        RecalcRowFromEdit(TextEdit17)
     End Sub
 
     Private Sub RecalcRowFromEdit08(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit15())
+        RecalcRowFromEdit(TextEdit15)
     End Sub
 
     Private Sub RecalcRowFromEdit09(sender As Object, e As EventArgs)
-        RecalcRowFromEdit(GetTextEdit13())
+        RecalcRowFromEdit(TextEdit13)
     End Sub
 
     ''' <summary>
@@ -502,8 +502,8 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' The total is reset before the sum, so if the sum throws, the stored total is 0
             ' rather than the previous line's value.
             _runningTotal = 0
-            _runningTotal = CDec(GetNoteTextBox().EditValue * GetInputTextBox08().EditValue + GetTextEdit10().EditValue * GetInputTextBox07().EditValue + GetTextEdit06().EditValue * GetInputTextBox06().EditValue + GetTextEdit02().EditValue * GetInputTextBox05().EditValue)
-            GetInputTextBox04().EditValue = _runningTotal
+            _runningTotal = CDec(NoteTextBox.EditValue * InputTextBox08.EditValue + TextEdit10.EditValue * InputTextBox07.EditValue + TextEdit06.EditValue * InputTextBox06.EditValue + TextEdit02.EditValue * InputTextBox05.EditValue)
+            InputTextBox04.EditValue = _runningTotal
             _activeEdit.EditValue = _runningTotal
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143385486) & ex.Message.ToString(), 10000)
@@ -511,19 +511,19 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub SelectAllInEdit22(sender As Object, e As EventArgs)
-        GetReferenceTextBox().SelectAll()
+        ReferenceTextBox.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit23(sender As Object, e As EventArgs)
-        GetTextEdit08().SelectAll()
+        TextEdit08.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit24(sender As Object, e As EventArgs)
-        GetTextEdit04().SelectAll()
+        TextEdit04.SelectAll()
     End Sub
 
     Private Sub SelectAllInEdit25(sender As Object, e As EventArgs)
-        GetExtraTextBox().SelectAll()
+        ExtraTextBox.SelectAll()
     End Sub
 
     ''' <summary>
@@ -544,12 +544,12 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub OpenFirstReport(sender As Object, e As EventArgs)
         Try
-            If Not GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1143385524), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Exit Sub
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144264870)) Then
-                Dim frm As New RecordPickerForm2(CInt(GetProductSearch().EditValue), 1024, 728, String.Empty, True, True, True, Nothing, CallerVerifier.GetString2(-1144101327), 1)
+                Dim frm As New RecordPickerForm2(CInt(ProductSearch.EditValue), 1024, 728, String.Empty, True, True, True, Nothing, CallerVerifier.GetString2(-1144101327), 1)
                 AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -560,12 +560,12 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub OpenSecondReport(sender As Object, e As EventArgs)
         Try
-            If Not GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1143385524), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Exit Sub
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144264870)) Then
-                Dim frm As New RecordPickerForm2(CInt(GetSupplierSearch().EditValue), 1024, 728, String.Empty, True, True, True, Nothing, CallerVerifier.GetString2(-1144101327), 2)
+                Dim frm As New RecordPickerForm2(CInt(SupplierSearch.EditValue), 1024, 728, String.Empty, True, True, True, Nothing, CallerVerifier.GetString2(-1144101327), 2)
                 AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -576,12 +576,12 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub OpenThirdReport(sender As Object, e As EventArgs)
         Try
-            If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1143385524), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Exit Sub
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144264870)) Then
-                Dim frm As New RecordPickerForm2(CInt(GetWarehouseSearch().EditValue), 1024, 728, String.Empty, True, True, True, Nothing, CallerVerifier.GetString2(-1144101327), 3)
+                Dim frm As New RecordPickerForm2(CInt(WarehouseSearch.EditValue), 1024, 728, String.Empty, True, True, True, Nothing, CallerVerifier.GetString2(-1144101327), 3)
                 AddOwnedForm(frm)
                 frm.Show()
             End If

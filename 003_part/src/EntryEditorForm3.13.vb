@@ -12,14 +12,14 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             ' Stays disabled while the action runs; the Finally block re-enables it even after a
             ' failure.
-            GetClearFilterItem().Enabled = False
+            ClearFilterItem.Enabled = False
             If _allowEdit2 Then
-                If Await ValidateAsync() Then
+                If Await SaveRecords() Then
                     ' If a value is Nothing, SetValue throws, so later preferences stay unwritten
                     ' and the report is skipped.
-                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431315), AppHelper.GetLookUpValueOrNull(GetTypeLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
-                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431312), AppHelper.GetSearchLookUpText(GetProductSearch()), Microsoft.Win32.RegistryValueKind.String)
-                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431333), AppHelper.GetLookUpValueOrNull(GetChannelLookUp(), False), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431315), AppHelper.GetLookUpValueOrNull(TypeLookUp, False), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431312), AppHelper.GetSearchLookUpText(ProductSearch), Microsoft.Win32.RegistryValueKind.String)
+                    DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431333), AppHelper.GetLookUpValueOrNull(ChannelLookUp, False), Microsoft.Win32.RegistryValueKind.String)
                     DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431339), AppHelper.GetLookUpValueOrNull(RegionLookup, False), Microsoft.Win32.RegistryValueKind.String)
 
                     DataSetLoader.PrintReportAsync(Me, _recordId, _captionEdited, True, True, False)
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         Finally
-            GetClearFilterItem().Enabled = True
+            ClearFilterItem.Enabled = True
         End Try
     End Sub
 

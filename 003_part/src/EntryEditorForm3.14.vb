@@ -9,7 +9,7 @@ Partial Public Class EntryEditorForm3
             Return False
         End If
         If ValidateInput() = False Then Return False
-        Dim Name As String = PostingService.FormatTimestampedCode(CStr(GetStatusLookUp().EditValue))
+        Dim Name As String = PostingService.FormatTimestampedCode(CStr(StatusLookUp.EditValue))
         If Name.Length <> 18 Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143434488)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
@@ -33,40 +33,40 @@ Partial Public Class EntryEditorForm3
         Command.Transaction = Transaction
         Try
             Dim Sql As String = CallerVerifier.GetString2(-1143433737)
-            Dim Key As String = CallerVerifier.GetString2(-1144101247) & Name & CallerVerifier.GetString2(-1144252568) & GetStatusLookUp().EditValue & CallerVerifier.GetString2(-1144252568) & GetCategoryLookUp().EditValue & CallerVerifier.GetString2(-1144252568) & GetTypeLookUp().EditValue & CallerVerifier.GetString2(-1144016215) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144016215) & String.Empty & GetProductSearch().EditValue & CallerVerifier.GetString2(-1144066343) & IIf(GetQuantityTextBox().Tag = 0, CallerVerifier.GetString2(-1144224437), GetQuantityTextBox().Tag) & CallerVerifier.GetString2(-1144066343) & GetSupplierSearch().EditValue & CallerVerifier.GetString2(-1144066343) & IIf(ContactEdit.Tag = 0, CallerVerifier.GetString2(-1144224437), ContactEdit.Tag) & CallerVerifier.GetString2(-1144066343) & IIf(DiscountEdit.Tag = 0, CallerVerifier.GetString2(-1144224437), DiscountEdit.Tag) & CallerVerifier.GetString2(-1144066343) & GetExtraEdit().EditValue.ToString
+            Dim Key As String = CallerVerifier.GetString2(-1144101247) & Name & CallerVerifier.GetString2(-1144252568) & StatusLookUp.EditValue & CallerVerifier.GetString2(-1144252568) & CategoryLookUp.EditValue & CallerVerifier.GetString2(-1144252568) & TypeLookUp.EditValue & CallerVerifier.GetString2(-1144016215) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144016215) & String.Empty & ProductSearch.EditValue & CallerVerifier.GetString2(-1144066343) & IIf(QuantityTextBox.Tag = 0, CallerVerifier.GetString2(-1144224437), QuantityTextBox.Tag) & CallerVerifier.GetString2(-1144066343) & SupplierSearch.EditValue & CallerVerifier.GetString2(-1144066343) & IIf(ContactEdit.Tag = 0, CallerVerifier.GetString2(-1144224437), ContactEdit.Tag) & CallerVerifier.GetString2(-1144066343) & IIf(DiscountEdit.Tag = 0, CallerVerifier.GetString2(-1144224437), DiscountEdit.Tag) & CallerVerifier.GetString2(-1144066343) & ExtraEdit.EditValue.ToString
             AppHelper.AppendFieldIfNotEmpty(AccountEdit.Text, CallerVerifier.GetString2(-1143433935), Sql, Key)
             AppHelper.AppendFieldIfNotEmpty(RemarksEdit.Text, CallerVerifier.GetString2(-1143433960), Sql, Key)
             AppHelper.AppendFieldIfNotEmpty(SupplierContactEdit.Text, CallerVerifier.GetString2(-1143433498), Sql, Key)
             AppHelper.AppendFieldIfNotEmpty(SupplierEdit.Text, CallerVerifier.GetString2(-1143433534), Sql, Key)
-            AppHelper.AppendLookUpValue(GetChannelLookUp(), CallerVerifier.GetString2(-1143433555), Sql, Key)
+            AppHelper.AppendLookUpValue(ChannelLookUp, CallerVerifier.GetString2(-1143433555), Sql, Key)
             AppHelper.AppendLookUpValue(RegionLookup, CallerVerifier.GetString2(-1143433543), Sql, Key)
-            AppHelper.AppendSearchLookUpRawValue(GetWarehouseSearch(), CallerVerifier.GetString2(-1143433590), Sql, Key)
-            AppHelper.AppendFieldToLists(GetTextEdit01().EditValue, CallerVerifier.GetString2(-1143433575), Sql, Key, True, False, False)
-            AppHelper.AppendLookUpValue(GetUnitLookUp(), CallerVerifier.GetString2(-1143433623), Sql, Key)
-            AppHelper.AppendLookUpValue(GetOwnerLookUp(), CallerVerifier.GetString2(-1143433603), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit12().EditValue, CallerVerifier.GetString2(-1143433650), Sql, Key)
-            AppHelper.AppendDecimalField(GetReferenceTextBox().EditValue, CallerVerifier.GetString2(-1143433646), Sql, Key)
-            AppHelper.AppendDecimalField(GetNoteTextBox().EditValue, CallerVerifier.GetString2(-1143433692), Sql, Key)
-            AppHelper.AppendFieldToLists(GetTextEdit11().EditValue, CallerVerifier.GetString2(-1143433718), Sql, Key, True, False, False)
-            AppHelper.AppendLookUpValue(GetLookUpEdit06(), CallerVerifier.GetString2(-1143433702), Sql, Key)
-            AppHelper.AppendLookUpValue(GetLookUpEdit05(), CallerVerifier.GetString2(-1143433234), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit09().EditValue, CallerVerifier.GetString2(-1143433217), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit08().EditValue, CallerVerifier.GetString2(-1143433277), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit10().EditValue, CallerVerifier.GetString2(-1143433259), Sql, Key)
-            AppHelper.AppendFieldToLists(GetTextEdit07().EditValue, CallerVerifier.GetString2(-1143433285), Sql, Key, True, False, False)
-            AppHelper.AppendLookUpValue(GetLookUpEdit04(), CallerVerifier.GetString2(-1143433333), Sql, Key)
-            AppHelper.AppendLookUpValue(GetLookUpEdit03(), CallerVerifier.GetString2(-1143433313), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit05().EditValue, CallerVerifier.GetString2(-1143433368), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit04().EditValue, CallerVerifier.GetString2(-1143433348), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit06().EditValue, CallerVerifier.GetString2(-1143433402), Sql, Key)
-            AppHelper.AppendFieldToLists(GetTextEdit03().EditValue, CallerVerifier.GetString2(-1143433388), Sql, Key, True, False, False)
-            AppHelper.AppendLookUpValue(GetLookUpEdit02(), CallerVerifier.GetString2(-1143433436), Sql, Key)
-            AppHelper.AppendLookUpValue(GetLookUpEdit01(), CallerVerifier.GetString2(-1143433464), Sql, Key)
-            AppHelper.AppendDecimalField(GetReferenceCodeTextBox().EditValue, CallerVerifier.GetString2(-1143433447), Sql, Key)
-            AppHelper.AppendDecimalField(GetExtraTextBox().EditValue, CallerVerifier.GetString2(-1143432979), Sql, Key)
-            AppHelper.AppendDecimalField(GetTextEdit02().EditValue, CallerVerifier.GetString2(-1143432969), Sql, Key)
+            AppHelper.AppendSearchLookUpRawValue(WarehouseSearch, CallerVerifier.GetString2(-1143433590), Sql, Key)
+            AppHelper.AppendFieldToLists(TextEdit01.EditValue, CallerVerifier.GetString2(-1143433575), Sql, Key, True, False, False)
+            AppHelper.AppendLookUpValue(UnitLookUp, CallerVerifier.GetString2(-1143433623), Sql, Key)
+            AppHelper.AppendLookUpValue(OwnerLookUp, CallerVerifier.GetString2(-1143433603), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit12.EditValue, CallerVerifier.GetString2(-1143433650), Sql, Key)
+            AppHelper.AppendDecimalField(ReferenceTextBox.EditValue, CallerVerifier.GetString2(-1143433646), Sql, Key)
+            AppHelper.AppendDecimalField(NoteTextBox.EditValue, CallerVerifier.GetString2(-1143433692), Sql, Key)
+            AppHelper.AppendFieldToLists(TextEdit11.EditValue, CallerVerifier.GetString2(-1143433718), Sql, Key, True, False, False)
+            AppHelper.AppendLookUpValue(LookUpEdit06, CallerVerifier.GetString2(-1143433702), Sql, Key)
+            AppHelper.AppendLookUpValue(LookUpEdit05, CallerVerifier.GetString2(-1143433234), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit09.EditValue, CallerVerifier.GetString2(-1143433217), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit08.EditValue, CallerVerifier.GetString2(-1143433277), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit10.EditValue, CallerVerifier.GetString2(-1143433259), Sql, Key)
+            AppHelper.AppendFieldToLists(TextEdit07.EditValue, CallerVerifier.GetString2(-1143433285), Sql, Key, True, False, False)
+            AppHelper.AppendLookUpValue(LookUpEdit04, CallerVerifier.GetString2(-1143433333), Sql, Key)
+            AppHelper.AppendLookUpValue(LookUpEdit03, CallerVerifier.GetString2(-1143433313), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit05.EditValue, CallerVerifier.GetString2(-1143433368), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit04.EditValue, CallerVerifier.GetString2(-1143433348), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit06.EditValue, CallerVerifier.GetString2(-1143433402), Sql, Key)
+            AppHelper.AppendFieldToLists(TextEdit03.EditValue, CallerVerifier.GetString2(-1143433388), Sql, Key, True, False, False)
+            AppHelper.AppendLookUpValue(LookUpEdit02, CallerVerifier.GetString2(-1143433436), Sql, Key)
+            AppHelper.AppendLookUpValue(LookUpEdit01, CallerVerifier.GetString2(-1143433464), Sql, Key)
+            AppHelper.AppendDecimalField(ReferenceCodeTextBox.EditValue, CallerVerifier.GetString2(-1143433447), Sql, Key)
+            AppHelper.AppendDecimalField(ExtraTextBox.EditValue, CallerVerifier.GetString2(-1143432979), Sql, Key)
+            AppHelper.AppendDecimalField(TextEdit02.EditValue, CallerVerifier.GetString2(-1143432969), Sql, Key)
             AppHelper.AppendFieldToLists(CommentMemo.Text, CallerVerifier.GetString2(-1144495361), Sql, Key, True, False, False)
-            AppHelper.AppendBooleanField(GetOptionCheck06().Checked, CallerVerifier.GetString2(-1143433019), Sql, Key)
+            AppHelper.AppendBooleanField(OptionCheck06.Checked, CallerVerifier.GetString2(-1143433019), Sql, Key)
             Dim Value As String = Sql & CallerVerifier.GetString2(-1144495455) & Key & CallerVerifier.GetString2(-1144100262)
             Command.CommandText = Value
             Command.ExecuteNonQuery()
@@ -115,8 +115,8 @@ Partial Public Class EntryEditorForm3
                         Path = String.Empty
                         Index = 0
                     End If
-                    If GridHelper.ValidateLookUpEdit(GetLookUpEdit07(), String.Empty, False, False) And Not GetArchivedCheckEdit().Checked Then Hash = GetLookUpEdit07().EditValue Else Hash = CallerVerifier.GetString2(-1144224437)
-                    Value = CallerVerifier.GetString2(-1143432732) & _rowIndex.ToString & CallerVerifier.GetString2(-1144066343) & BatchNumber.ToString & CallerVerifier.GetString2(-1144120393) & ItemLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Path) & CallerVerifier.GetString2(-1144016215) & IIf(Index = 0, CallerVerifier.GetString2(-1144224437), Index.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(CommentMemo.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(CommentMemo.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                    If GridHelper.ValidateLookUpEdit(LookUpEdit07, String.Empty, False, False) And Not ArchivedCheckEdit.Checked Then Hash = LookUpEdit07.EditValue Else Hash = CallerVerifier.GetString2(-1144224437)
+                    Value = CallerVerifier.GetString2(-1143432732) & _rowIndex.ToString & CallerVerifier.GetString2(-1144066343) & BatchNumber.ToString & CallerVerifier.GetString2(-1144120393) & ItemLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Path) & CallerVerifier.GetString2(-1144016215) & IIf(Index = 0, CallerVerifier.GetString2(-1144224437), Index.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(CommentMemo.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(CommentMemo.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                     Command.CommandText = Value
                     Command.ExecuteNonQuery()
                     Command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -133,8 +133,8 @@ Partial Public Class EntryEditorForm3
                                     Return False
                                 End If
                                 Dim [Step] As Integer = 0
-                                If GridHelper.ValidateLookUpEdit(GetLookUpEdit08(), String.Empty, False, False) Then [Step] = GetLookUpEdit08().EditValue
-                                Value = PostingService.BuildPostingLine(Retries, Record, String.Empty, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(_targetEdit.EditValue))), IsValid, GetActiveCheckEdit().Checked, _flagOne, _alternateKeyColumn, [Step])
+                                If GridHelper.ValidateLookUpEdit(LookUpEdit08, String.Empty, False, False) Then [Step] = LookUpEdit08.EditValue
+                                Value = PostingService.BuildPostingLine(Retries, Record, String.Empty, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(_targetEdit.EditValue))), IsValid, ActiveCheckEdit.Checked, _flagOne, _alternateKeyColumn, [Step])
                                 If Value.Length > 0 Then
                                     Command.CommandText = Value
                                     Command.ExecuteNonQuery()
@@ -196,7 +196,7 @@ Partial Public Class EntryEditorForm3
                     Transaction.Rollback() : Return False
                 End Try
                 Try
-                    If GetArchivedCheckEdit().Checked Then
+                    If ArchivedCheckEdit.Checked Then
                         Dim Message As String = String.Empty
                         Dim Cancelled As Boolean = True
                         If Cancelled Then
@@ -215,7 +215,7 @@ Partial Public Class EntryEditorForm3
                             Offset = Index
                         End If
                         Sql = CallerVerifier.GetString2(-1143432249)
-                        Key = _rowIndex.ToString & CallerVerifier.GetString2(-1144066343) & _activeRowIndex.ToString & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Message) & CallerVerifier.GetString2(-1144016215) & Offset.ToString & CallerVerifier.GetString2(-1144129908)
+                        Key = _rowIndex.ToString & CallerVerifier.GetString2(-1144066343) & _activeRowIndex.ToString & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Message) & CallerVerifier.GetString2(-1144016215) & Offset.ToString & CallerVerifier.GetString2(-1144129908)
                         AppHelper.AppendFieldToLists(CommentMemo.Text, CallerVerifier.GetString2(-1144488434), Sql, Key, True, False, False)
                         Value = Sql & CallerVerifier.GetString2(-1144495455) & Key & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
@@ -223,7 +223,7 @@ Partial Public Class EntryEditorForm3
                         Command.CommandText = CallerVerifier.GetString2(-1144203384)
                         Dim Flags As Integer = Command.ExecuteScalar
                         If Flags > 0 Then
-                            Hash = GetLookUpEdit07().EditValue
+                            Hash = LookUpEdit07.EditValue
                             Value = CallerVerifier.GetString2(-1143418807) & Retries.ToString
                             Command.CommandText = Value
                             Dim Amount As Decimal = Command.ExecuteScalar
@@ -245,11 +245,11 @@ Partial Public Class EntryEditorForm3
                     Transaction.Rollback() : Return False
                 End Try
                 Try
-                    If GetNoteTextEdit().EditValue <> 0 Then
-                        Value = CallerVerifier.GetString2(-1144355073) & GetCustomerLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                    If NoteTextEdit.EditValue <> 0 Then
+                        Value = CallerVerifier.GetString2(-1144355073) & CustomerLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         ColumnIndex = Command.ExecuteScalar
-                        If ColumnIndex = 0 Then ColumnIndex = GetCustomerLookUp().EditValue
+                        If ColumnIndex = 0 Then ColumnIndex = CustomerLookUp.EditValue
                         Value = CallerVerifier.GetString2(-1144355187) & ColumnIndex.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Label = Command.ExecuteScalar
@@ -259,7 +259,7 @@ Partial Public Class EntryEditorForm3
                         Value = CallerVerifier.GetString2(-1144355303) & ColumnIndex.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         IsValid = Command.ExecuteScalar
-                        Value = CallerVerifier.GetString2(-1144354850) & GetCustomerLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1144354850) & CustomerLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Attempts = Command.ExecuteScalar
                         If FirstTag = 0 Then
@@ -280,7 +280,7 @@ Partial Public Class EntryEditorForm3
                             Offset = Index
                         End If
                         Hash = CallerVerifier.GetString2(-1144224437)
-                        Value = CallerVerifier.GetString2(-1143421403) & FirstItemId.ToString & CallerVerifier.GetString2(-1144066343) & FirstTag.ToString & CallerVerifier.GetString2(-1144120393) & GetCustomerLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(RemarksMemo.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(RemarksMemo.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1143421403) & FirstItemId.ToString & CallerVerifier.GetString2(-1144066343) & FirstTag.ToString & CallerVerifier.GetString2(-1144120393) & CustomerLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(RemarksMemo.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(RemarksMemo.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Command.ExecuteNonQuery()
                         Command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -290,7 +290,7 @@ Partial Public Class EntryEditorForm3
                                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143431963)), _currentEdit.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 Transaction.Rollback() : Return False
                             End If
-                            Value = PostingService.BuildPostingLine(Total, _currentRow, String.Empty, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(GetNoteTextEdit().EditValue))), IsValid, True, FirstLevel, FirstLabel, 0)
+                            Value = PostingService.BuildPostingLine(Total, _currentRow, String.Empty, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(NoteTextEdit.EditValue))), IsValid, True, FirstLevel, FirstLabel, 0)
                             If Value.Length > 0 Then
                                 Command.CommandText = Value
                                 Command.ExecuteNonQuery()
@@ -376,7 +376,7 @@ Partial Public Class EntryEditorForm3
                             Offset = Index
                         End If
                         Hash = CallerVerifier.GetString2(-1144224437)
-                        Value = CallerVerifier.GetString2(-1143421403) & SecondItemId.ToString & CallerVerifier.GetString2(-1144066343) & RateIndex.ToString & CallerVerifier.GetString2(-1144120393) & AccountLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(RemarksMemo.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(RemarksMemo.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1143421403) & SecondItemId.ToString & CallerVerifier.GetString2(-1144066343) & RateIndex.ToString & CallerVerifier.GetString2(-1144120393) & AccountLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(RemarksMemo.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(RemarksMemo.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Command.ExecuteNonQuery()
                         Command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -386,7 +386,7 @@ Partial Public Class EntryEditorForm3
                                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143431963)), _currentEdit.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 Transaction.Rollback() : Return False
                             End If
-                            Value = PostingService.BuildPostingLine(Limit, _currentRow, String.Empty, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(GetNoteTextEdit().EditValue))), IsValid, True, SecondLevel, SecondLabel, 0)
+                            Value = PostingService.BuildPostingLine(Limit, _currentRow, String.Empty, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(NoteTextEdit.EditValue))), IsValid, True, SecondLevel, SecondLabel, 0)
                             If Value.Length > 0 Then
                                 Command.CommandText = Value
                                 Command.ExecuteNonQuery()
@@ -444,15 +444,15 @@ Partial Public Class EntryEditorForm3
                     Transaction.Rollback() : Return False
                 End Try
                 Try
-                    If GetTextEdit33().EditValue > 0 Or CodeEdit.EditValue > 0 Or GetTextEdit34().EditValue > 0 Then
+                    If TextEdit33.EditValue > 0 Or CodeEdit.EditValue > 0 Or TextEdit34.EditValue > 0 Then
                         Dim Note As String = String.Empty
-                        AppendEnabledText(GetTextEdit32(), Note)
+                        AppendEnabledText(TextEdit32, Note)
                         AppendEnabledText(NoteEdit, Note)
                         AppendEnabledText(ReferenceEdit, Note)
-                        Value = CallerVerifier.GetString2(-1144355073) & RegionLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1144355073) & RegionSearchLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         ColumnIndex = Command.ExecuteScalar
-                        If ColumnIndex = 0 Then ColumnIndex = RegionLookup.EditValue
+                        If ColumnIndex = 0 Then ColumnIndex = RegionSearchLookup.EditValue
                         Value = CallerVerifier.GetString2(-1144355187) & ColumnIndex.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Label = Command.ExecuteScalar
@@ -462,7 +462,7 @@ Partial Public Class EntryEditorForm3
                         Value = CallerVerifier.GetString2(-1144355303) & ColumnIndex.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         IsValid = Command.ExecuteScalar
-                        Value = CallerVerifier.GetString2(-1144354850) & RegionLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1144354850) & RegionSearchLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Attempts = Command.ExecuteScalar
                         If HeaderCount = 0 Then
@@ -484,19 +484,19 @@ Partial Public Class EntryEditorForm3
                             Offset = Index
                         End If
                         Hash = CallerVerifier.GetString2(-1144224437)
-                        Value = CallerVerifier.GetString2(-1143421403) & ThirdItemId.ToString & CallerVerifier.GetString2(-1144066343) & HeaderCount.ToString & CallerVerifier.GetString2(-1144120393) & RegionLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(Note.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(Note) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1143421403) & ThirdItemId.ToString & CallerVerifier.GetString2(-1144066343) & HeaderCount.ToString & CallerVerifier.GetString2(-1144120393) & RegionLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(Note.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(Note) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Command.ExecuteNonQuery()
                         Command.CommandText = CallerVerifier.GetString2(-1144203384)
                         Position = Command.ExecuteScalar
                         If Position > 0 Then
-                            If GetTextEdit33().EditValue > 0 Then
+                            If TextEdit33.EditValue > 0 Then
                                 _headerRow = _headerTable.Rows.Find(RegionNameEdit.Tag)
                                 If _headerRow Is Nothing Then
                                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143421102)) & CallerVerifier.GetString2(-1144118488) & RegionNameEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     Transaction.Rollback() : Return False
                                 End If
-                                Value = PostingService.BuildPostingLine(Position, _headerRow, GetTextEdit32().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(GetTextEdit33().EditValue))), IsValid, True, ThirdLevel, ThirdLabel, 0)
+                                Value = PostingService.BuildPostingLine(Position, _headerRow, TextEdit32.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(TextEdit33.EditValue))), IsValid, True, ThirdLevel, ThirdLabel, 0)
                                 If Value.Length > 0 Then
                                     Command.CommandText = Value
                                     Command.ExecuteNonQuery()
@@ -518,13 +518,13 @@ Partial Public Class EntryEditorForm3
                                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143420727) & _headerRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143420744), 10000)
                                 End If
                             End If
-                            If GetTextEdit34().EditValue > 0 Then
-                                _headerRow = _headerTable.Rows.Find(GetRegionDetailEdit().Tag)
+                            If TextEdit34.EditValue > 0 Then
+                                _headerRow = _headerTable.Rows.Find(RegionDetailEdit.Tag)
                                 If _headerRow Is Nothing Then
-                                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143421102)) & CallerVerifier.GetString2(-1144118488) & GetRegionDetailEdit().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143421102)) & CallerVerifier.GetString2(-1144118488) & RegionDetailEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     Transaction.Rollback() : Return False
                                 End If
-                                Value = PostingService.BuildPostingLine(Position, _headerRow, ReferenceEdit.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(GetTextEdit34().EditValue))), IsValid, True, ThirdLevel, ThirdLabel, 0)
+                                Value = PostingService.BuildPostingLine(Position, _headerRow, ReferenceEdit.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(TextEdit34.EditValue))), IsValid, True, ThirdLevel, ThirdLabel, 0)
                                 If Value.Length > 0 Then
                                     Command.CommandText = Value
                                     Command.ExecuteNonQuery()
@@ -612,19 +612,19 @@ Partial Public Class EntryEditorForm3
                             Offset = Index
                         End If
                         Hash = CallerVerifier.GetString2(-1144224437)
-                        Value = CallerVerifier.GetString2(-1143421403) & FourthItemId.ToString & CallerVerifier.GetString2(-1144066343) & FourthTag.ToString & CallerVerifier.GetString2(-1144120393) & SupplierLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(GetNameTextBox().Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(Note.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(Note) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                        Value = CallerVerifier.GetString2(-1143421403) & FourthItemId.ToString & CallerVerifier.GetString2(-1144066343) & FourthTag.ToString & CallerVerifier.GetString2(-1144120393) & SupplierLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(Label) & CallerVerifier.GetString2(-1144016215) & IIf(Offset = 0, CallerVerifier.GetString2(-1144224437), Offset.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(Title) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(Code) & CallerVerifier.GetString2(-1144016215) & IIf(Attempts = 0, CallerVerifier.GetString2(-1144224437), Attempts.ToString) & CallerVerifier.GetString2(-1144066343) & Count.ToString & CallerVerifier.GetString2(-1143421111) & Hash & CallerVerifier.GetString2(-1143421116) & IIf(Note.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(Note) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                         Command.CommandText = Value
                         Command.ExecuteNonQuery()
                         Command.CommandText = CallerVerifier.GetString2(-1144354481)
                         Version = Command.ExecuteScalar
                         If Version > 0 Then
-                            If GetTextEdit33().EditValue > 0 Then
+                            If TextEdit33.EditValue > 0 Then
                                 _headerRow = _headerTable.Rows.Find(RegionNameEdit.Tag)
                                 If _headerRow Is Nothing Then
                                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143421102)) & CallerVerifier.GetString2(-1144118488) & RegionNameEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     Transaction.Rollback() : Return False
                                 End If
-                                Value = PostingService.BuildPostingLine(Version, _headerRow, GetTextEdit32().Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(GetTextEdit33().EditValue))), IsValid, True, FourthLevel, FourthLabel, 0)
+                                Value = PostingService.BuildPostingLine(Version, _headerRow, TextEdit32.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(TextEdit33.EditValue))), IsValid, True, FourthLevel, FourthLabel, 0)
                                 If Value.Length > 0 Then
                                     Command.CommandText = Value
                                     Command.ExecuteNonQuery()
@@ -646,13 +646,13 @@ Partial Public Class EntryEditorForm3
                                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143420727) & _headerRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143420744), 10000)
                                 End If
                             End If
-                            If GetTextEdit34().EditValue > 0 Then
-                                _headerRow = _headerTable.Rows.Find(GetRegionDetailEdit().Tag)
+                            If TextEdit34.EditValue > 0 Then
+                                _headerRow = _headerTable.Rows.Find(RegionDetailEdit.Tag)
                                 If _headerRow Is Nothing Then
-                                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143421102)) & CallerVerifier.GetString2(-1144118488) & GetRegionDetailEdit().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143421102)) & CallerVerifier.GetString2(-1144118488) & RegionDetailEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     Transaction.Rollback() : Return False
                                 End If
-                                Value = PostingService.BuildPostingLine(Version, _headerRow, ReferenceEdit.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(GetTextEdit34().EditValue))), IsValid, True, FourthLevel, FourthLabel, 0)
+                                Value = PostingService.BuildPostingLine(Version, _headerRow, ReferenceEdit.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(CStr(TextEdit34.EditValue))), IsValid, True, FourthLevel, FourthLabel, 0)
                                 If Value.Length > 0 Then
                                     Command.CommandText = Value
                                     Command.ExecuteNonQuery()
@@ -715,12 +715,12 @@ Partial Public Class EntryEditorForm3
                 Transaction.Commit()
                 GridHelper.ShowWarningNotice(String.Empty)
                 _recordId = RowIndex
-                Me.LoadRecord(_recordId)
+                Me.LoadRecord()
                 If _pendingCount = 1 Then
                     ShowCalculationResult(Nothing, Nothing)
                 ElseIf _pendingCount = 2 Or _pendingCount = 3 Then
-                    _isDirty = Await DataImporter.RunFormWithOptionsAsync(Me, False, Retries, False, True, Nothing, Nothing, True, GetInputTextBox03(), 2, Nothing, False, False, 0)
-                    If _isDirty = False Then GridHelper.ShowWarningAlert(GetInputTextBox03().Text, 5000)
+                    _isDirty = Await DataImporter.RunFormWithOptionsAsync(Me, False, Retries, False, True, Nothing, Nothing, True, InputTextBox03, 2, Nothing, False, False, 0)
+                    If _isDirty = False Then GridHelper.ShowWarningAlert(InputTextBox03.Text, 5000)
                 End If
                 Return True
             Catch SqlError As SqlClient.SqlException

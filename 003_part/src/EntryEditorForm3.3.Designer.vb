@@ -1,30 +1,23 @@
 Partial Class EntryEditorForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents PrimaryEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents HeaderCodeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit05 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoLabel05 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CodeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ReferenceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NoteEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents HeaderLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SubtitleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AmountEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents QuantityEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PriceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DiscountEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TotalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TaxLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ShippingEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GrandTotalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TimeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents EndDateEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OwnerEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ContactEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PriorityLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CategoryEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ReasonLabel As DevExpress.XtraEditors.LabelControl
@@ -41,18 +34,17 @@ Partial Class EntryEditorForm3
     Friend WithEvents SupplierCodeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SupplierContactEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SupplierNoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents RegionLookup As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents RegionSearchLookup As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents RegionGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents RegionEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit06 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RegionCodeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RegionNameEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ZoneEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ZoneLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AreaLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AreaEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents AreaNoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents AreaNoteEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit07 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents AreaNameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BranchEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents BranchCodeEdit As DevExpress.XtraEditors.TextEdit

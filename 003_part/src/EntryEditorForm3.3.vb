@@ -28,27 +28,27 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' Editors are added in matching pairs (30/31, 28/29 … 12/13). Index i of _leftControls
             ' lines up with index i of _rightControls, so the two lists must stay in this order
             ' and the same length.
-            _leftControls.Add(GetTextEdit30())
-            _leftControls.Add(GetTextEdit28())
-            _leftControls.Add(GetTextEdit26())
-            _leftControls.Add(GetTextEdit24())
-            _leftControls.Add(GetTextEdit22())
-            _leftControls.Add(GetTextEdit20())
-            _leftControls.Add(GetTextEdit18())
-            _leftControls.Add(GetTextEdit16())
-            _leftControls.Add(GetTextEdit14())
-            _leftControls.Add(GetTextEdit12())
+            _leftControls.Add(TextEdit30)
+            _leftControls.Add(TextEdit28)
+            _leftControls.Add(TextEdit26)
+            _leftControls.Add(TextEdit24)
+            _leftControls.Add(TextEdit22)
+            _leftControls.Add(TextEdit20)
+            _leftControls.Add(TextEdit18)
+            _leftControls.Add(TextEdit16)
+            _leftControls.Add(TextEdit14)
+            _leftControls.Add(TextEdit12)
 
-            _rightControls.Add(GetTextEdit31())
-            _rightControls.Add(GetTextEdit29())
-            _rightControls.Add(GetTextEdit27())
-            _rightControls.Add(GetTextEdit25())
-            _rightControls.Add(GetTextEdit23())
-            _rightControls.Add(GetTextEdit21())
-            _rightControls.Add(GetTextEdit19())
-            _rightControls.Add(GetTextEdit17())
-            _rightControls.Add(GetTextEdit15())
-            _rightControls.Add(GetTextEdit13())
+            _rightControls.Add(TextEdit31)
+            _rightControls.Add(TextEdit29)
+            _rightControls.Add(TextEdit27)
+            _rightControls.Add(TextEdit25)
+            _rightControls.Add(TextEdit23)
+            _rightControls.Add(TextEdit21)
+            _rightControls.Add(TextEdit19)
+            _rightControls.Add(TextEdit17)
+            _rightControls.Add(TextEdit15)
+            _rightControls.Add(TextEdit13)
 
         Catch ex As Exception
         End Try
@@ -69,12 +69,12 @@ Partial Public NotInheritable Class EntryEditorForm3
             _allowEdit = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143377719), False))
 
             If Not _detailsVisible Then
-                GetInputTextBox08().Visible = False
-                GetInputTextBox07().Visible = False
-                GetInputTextBox06().Visible = False
-                GetInputTextBox05().Visible = False
-                GetInputTextBox04().Visible = False
-                GetInfoLabel05().Visible = False
+                InputTextBox08.Visible = False
+                InputTextBox07.Visible = False
+                InputTextBox06.Visible = False
+                InputTextBox05.Visible = False
+                InputTextBox04.Visible = False
+                InfoLabel05.Visible = False
             End If
 
             ' The line number is read only when the setting is present, so a missing value leaves
@@ -157,8 +157,8 @@ Partial Public NotInheritable Class EntryEditorForm3
                     RegionNameEdit().Tag = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty)
                 Else
                     RegionNameEdit().Enabled = False
-                    GetTextEdit33().Enabled = False
-                    GetTextEdit32().Enabled = False
+                    TextEdit33.Enabled = False
+                    TextEdit32.Enabled = False
                 End If
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407566), String.Empty) <> String.Empty Then
                     _amountText = SqlClauseBuilder.FindRowValue(_headerTable, CallerVerifier.GetString2(-1144123753), CInt(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407566), String.Empty)))
@@ -246,12 +246,12 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' With _allowEdit2 set, the toolbar items are hidden and the values are loaded.
             ' Otherwise the record given by _recordId is loaded and the inputs are locked.
             If _allowEdit2 Then
-                GetClearFilterItem().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                ClearFilterItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                 SetBarItemsVisible(False)
                 LoadFormValues()
                 Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143378150))
             Else
-                GetClearFilterItem().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
+                ClearFilterItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
                 SetMode(_recordId)
                 SetControlsEnabled(False)
             End If
@@ -265,7 +265,7 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             _isLoading = False
             ' Translation runs in Finally, so captions are translated even after a failed load.
-            TranslationModule.TranslateForm(Me, GetMainBarManager(), Nothing)
+            TranslationModule.TranslateForm(Me, MainBarManager, Nothing)
 
         End Try
 
@@ -276,12 +276,12 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             ' Only hiding is handled. Passing True leaves the items as they are.
             If Not aVisible Then
-                GetImportItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetSaveItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetRefreshItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetEditItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetExportItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetStatusBar().Visible = False
+                ImportItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                SaveItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                RefreshItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                EditItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                ExportItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                StatusBar.Visible = False
             End If
 
         Catch ex As Exception
@@ -293,15 +293,15 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub SetControlsEnabled(ByVal aEnabled As Boolean)
         Try
-            GetNotesGroup().Enabled = aEnabled
-            GetSummaryGroup().Enabled = aEnabled
-            GetListGroup().Enabled = aEnabled
-            GetGroupControl01().Enabled = aEnabled
-            GetGroupControl02().Enabled = aEnabled
+            NotesGroup.Enabled = aEnabled
+            SummaryGroup.Enabled = aEnabled
+            ListGroup.Enabled = aEnabled
+            GroupControl01.Enabled = aEnabled
+            GroupControl02.Enabled = aEnabled
 
             ItemLookup().Enabled = aEnabled
             StartDateEdit.Enabled = aEnabled
-            GetNameTextBox().Enabled = aEnabled
+            NameTextBox.Enabled = aEnabled
         Catch ex As Exception
         End Try
     End Sub

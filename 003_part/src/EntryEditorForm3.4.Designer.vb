@@ -1,25 +1,25 @@
 Partial Class EntryEditorForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _extraTextEditFourteen As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit08 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _extraLabelSeventeen As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _extraSearchLookUpFour As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents CustomerLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _extraGridViewFour As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _extraTextEditFifteen As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit09 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _extraLabelEighteen As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _extraLabelNineteen As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _extraLabelTwenty As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _isActiveCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _isDefaultCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _saveMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _cancelMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _printMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _exportMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _importMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _deleteMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _newMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ActiveCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ArchivedCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SaveItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSplitButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EditItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ImportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton09 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmbCategory As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _helpButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _statusBarItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents ToolbarStatic01 As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents _fileSubItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents _copyMenuItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _pasteMenuItem As DevExpress.XtraBars.BarButtonItem
@@ -29,8 +29,8 @@ Partial Class EntryEditorForm3
     Friend WithEvents _findMenuItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _replaceMenuItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _sortMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _filterMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _refreshMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ClearFilterItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _viewSubItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents _toolsSubItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents _optionsMenuItem As DevExpress.XtraBars.BarButtonItem

@@ -33,52 +33,52 @@ Partial Public NotInheritable Class EntryEditorForm3
                 ' lines and option boxes are loaded. Fields set before the failure keep their new
                 ' values.
                 Try
-                    GridHelper.SetLookUpValue(GetStatusLookUp, dRow(CallerVerifier.GetString2(-1144287133)), True)
-                    GridHelper.SetLookUpValue(GetCategoryLookUp, dRow(CallerVerifier.GetString2(-1144287048)), True)
-                    GridHelper.SetLookUpValue(GetTypeLookUp, dRow(CallerVerifier.GetString2(-1144749283)), True)
-                    GridHelper.SetLookUpValue(GetChannelLookUp, dRow(CallerVerifier.GetString2(-1144287531)), True)
-                    GridHelper.SetLookUpValue(GetRegionLookUp, dRow(CallerVerifier.GetString2(-1144287151)), True)
-                    GetStartDateEdit.DateTime = CDate(dRow(CallerVerifier.GetString2(-1144104745)))
+                    GridHelper.SetLookUpValue(StatusLookUp, dRow(CallerVerifier.GetString2(-1144287133)), True)
+                    GridHelper.SetLookUpValue(CategoryLookUp, dRow(CallerVerifier.GetString2(-1144287048)), True)
+                    GridHelper.SetLookUpValue(TypeLookUp, dRow(CallerVerifier.GetString2(-1144749283)), True)
+                    GridHelper.SetLookUpValue(ChannelLookUp, dRow(CallerVerifier.GetString2(-1144287531)), True)
+                    GridHelper.SetLookUpValue(RegionLookUp, dRow(CallerVerifier.GetString2(-1144287151)), True)
+                    StartDateEdit.DateTime = CDate(dRow(CallerVerifier.GetString2(-1144104745)))
 
-                    GetNameTextBox.Text = CStr(dRow(CallerVerifier.GetString2(-1143377890)))
+                    NameTextBox.Text = CStr(dRow(CallerVerifier.GetString2(-1143377890)))
                     cmbCategory.Caption = CStr(dRow(CallerVerifier.GetString2(-1144124964)))
                     sSQLstring = CallerVerifier.GetString2(-1143417305) & dRow(CallerVerifier.GetString2(-1144733943)).ToString & CallerVerifier.GetString2(-1144100262)
-                    GetInputTextBox02.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
+                    InputTextBox02.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
 
-                    Text = CallerVerifier.GetString2(-1143377900) & GetInputTextBox02.Text
+                    Text = CallerVerifier.GetString2(-1143377900) & InputTextBox02.Text
 
-                    GetQuantityTextBox.Tag = dRow(CallerVerifier.GetString2(-1143379323))
+                    QuantityTextBox.Tag = dRow(CallerVerifier.GetString2(-1143379323))
                     ContactEdit.Tag = dRow(CallerVerifier.GetString2(-1143379442))
                     DiscountEdit.Tag = dRow(CallerVerifier.GetString2(-1143379026))
 
                     NTerritorry.Text = CStr(dRow(CallerVerifier.GetString2(-1143379207)))
-                    GetTextEdit11.Text = CStr(dRow(CallerVerifier.GetString2(-1143379580)))
-                    GetTextEdit07.Text = CStr(dRow(CallerVerifier.GetString2(-1143379520)))
-                    GetTextEdit03.Text = CStr(dRow(CallerVerifier.GetString2(-1143379935)))
-                    GetNoteTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379223))
-                    GetTextEdit10.EditValue = dRow(CallerVerifier.GetString2(-1143379532))
-                    GetTextEdit06.EditValue = dRow(CallerVerifier.GetString2(-1143379472))
-                    GetTextEdit02.EditValue = dRow(CallerVerifier.GetString2(-1143379887))
-                    GetReferenceTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379562))
-                    GetTextEdit08.EditValue = dRow(CallerVerifier.GetString2(-1143379502))
-                    GetTextEdit04.EditValue = dRow(CallerVerifier.GetString2(-1143379938))
-                    GetExtraTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379841))
+                    TextEdit11.Text = CStr(dRow(CallerVerifier.GetString2(-1143379580)))
+                    TextEdit07.Text = CStr(dRow(CallerVerifier.GetString2(-1143379520)))
+                    TextEdit03.Text = CStr(dRow(CallerVerifier.GetString2(-1143379935)))
+                    NoteTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379223))
+                    TextEdit10.EditValue = dRow(CallerVerifier.GetString2(-1143379532))
+                    TextEdit06.EditValue = dRow(CallerVerifier.GetString2(-1143379472))
+                    TextEdit02.EditValue = dRow(CallerVerifier.GetString2(-1143379887))
+                    ReferenceTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379562))
+                    TextEdit08.EditValue = dRow(CallerVerifier.GetString2(-1143379502))
+                    TextEdit04.EditValue = dRow(CallerVerifier.GetString2(-1143379938))
+                    ExtraTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379841))
                     ExtraValueEdit.EditValue = dRow(CallerVerifier.GetString2(-1143379641))
-                    GetTextEdit09.EditValue = dRow(CallerVerifier.GetString2(-1143379546))
-                    GetTextEdit05.EditValue = dRow(CallerVerifier.GetString2(-1143379486))
-                    GetReferenceCodeTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379901))
+                    TextEdit09.EditValue = dRow(CallerVerifier.GetString2(-1143379546))
+                    TextEdit05.EditValue = dRow(CallerVerifier.GetString2(-1143379486))
+                    ReferenceCodeTextBox.EditValue = dRow(CallerVerifier.GetString2(-1143379901))
 
-                    GridHelper.SetLookUpValue(GetUnitLookUp, dRow(CallerVerifier.GetString2(-1144748834)), True)
-                    GridHelper.SetLookUpValue(GetLookUpEdit06, dRow(CallerVerifier.GetString2(-1144748977)), True)
-                    GridHelper.SetLookUpValue(GetLookUpEdit04, dRow(CallerVerifier.GetString2(-1144748552)), True)
-                    GridHelper.SetLookUpValue(GetLookUpEdit02, dRow(CallerVerifier.GetString2(-1144748695)), True)
-                    GridHelper.SetLookUpValue(GetOwnerLookUp, dRow(CallerVerifier.GetString2(-1144748926)), True)
-                    GridHelper.SetLookUpValue(GetLookUpEdit05, dRow(CallerVerifier.GetString2(-1144749005)), True)
-                    GridHelper.SetLookUpValue(GetLookUpEdit03, dRow(CallerVerifier.GetString2(-1144748628)), True)
-                    GridHelper.SetLookUpValue(GetLookUpEdit01, dRow(CallerVerifier.GetString2(-1144748707)), True)
-                    GridHelper.SetSearchLookUpValue(GetProductSearch, dRow(CallerVerifier.GetString2(-1144748797)), False)
-                    GridHelper.SetSearchLookUpValue(GetSupplierSearch, dRow(CallerVerifier.GetString2(-1144748299)), False)
-                    GridHelper.SetSearchLookUpValue(GetWarehouseSearch, dRow(CallerVerifier.GetString2(-1144748359)), False)
+                    GridHelper.SetLookUpValue(UnitLookUp, dRow(CallerVerifier.GetString2(-1144748834)), True)
+                    GridHelper.SetLookUpValue(LookUpEdit06, dRow(CallerVerifier.GetString2(-1144748977)), True)
+                    GridHelper.SetLookUpValue(LookUpEdit04, dRow(CallerVerifier.GetString2(-1144748552)), True)
+                    GridHelper.SetLookUpValue(LookUpEdit02, dRow(CallerVerifier.GetString2(-1144748695)), True)
+                    GridHelper.SetLookUpValue(OwnerLookUp, dRow(CallerVerifier.GetString2(-1144748926)), True)
+                    GridHelper.SetLookUpValue(LookUpEdit05, dRow(CallerVerifier.GetString2(-1144749005)), True)
+                    GridHelper.SetLookUpValue(LookUpEdit03, dRow(CallerVerifier.GetString2(-1144748628)), True)
+                    GridHelper.SetLookUpValue(LookUpEdit01, dRow(CallerVerifier.GetString2(-1144748707)), True)
+                    GridHelper.SetSearchLookUpValue(ProductSearch, dRow(CallerVerifier.GetString2(-1144748797)), False)
+                    GridHelper.SetSearchLookUpValue(SupplierSearch, dRow(CallerVerifier.GetString2(-1144748299)), False)
+                    GridHelper.SetSearchLookUpValue(WarehouseSearch, dRow(CallerVerifier.GetString2(-1144748359)), False)
 
                     DescriptionEdit.EditValue = dRow(CallerVerifier.GetString2(-1143418857))
                     AccountEdit.EditValue = dRow(CallerVerifier.GetString2(-1143430110))
@@ -86,23 +86,23 @@ Partial Public NotInheritable Class EntryEditorForm3
                     SupplierContactEdit.EditValue = dRow(CallerVerifier.GetString2(-1143409475))
                     SupplierEdit.EditValue = dRow(CallerVerifier.GetString2(-1143409856))
 
-                    GetInputTextBox01.Tag = dRow(CallerVerifier.GetString2(-1144735599))
+                    InputTextBox01.Tag = dRow(CallerVerifier.GetString2(-1144735599))
                     ' The lookup runs only for a positive id. Zero or less leaves the text empty,
                     ' while the Tag still holds the raw value.
                     If dRow(CallerVerifier.GetString2(-1144735599)) > 0 Then
                         sSQLstring = CallerVerifier.GetString2(-1143377419) & dRow(CallerVerifier.GetString2(-1144735599)) & CallerVerifier.GetString2(-1144198236)
-                        GetInputTextBox01.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
+                        InputTextBox01.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
                     Else
-                        GetInputTextBox01.Text = String.Empty
+                        InputTextBox01.Text = String.Empty
                     End If
 
                     CommentMemo.Text = CStr(dRow(CallerVerifier.GetString2(-1144237197)))
-                    GetOptionCheck06.Checked = CBool(dRow(CallerVerifier.GetString2(-1143379756)))
+                    OptionCheck06.Checked = CBool(dRow(CallerVerifier.GetString2(-1143379756)))
 
                     ' These two are reset here because they are filled only when the linked query
                     ' below returns a row. Otherwise they would keep values from an earlier
                     ' record.
-                    GetNoteTextEdit.EditValue = 0.0
+                    NoteTextEdit.EditValue = 0.0
                     RemarksMemo.Text = String.Empty
                 Catch ex As Exception
                     SplashScreenManager.CloseForm(False)
@@ -113,11 +113,11 @@ Partial Public NotInheritable Class EntryEditorForm3
                 ' This uses the same query prefix as AccountLookup, RegionLookup and
                 ' SupplierLookup. Only the column supplying the id differs.
                 ItemLookup.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377246) & dRow(CallerVerifier.GetString2(-1144733943))), DataAccess.Connection, 30)
-                GetToolbarStatic01.Caption = CallerVerifier.GetString2(-1143381574) & DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143377310) & dRow(CallerVerifier.GetString2(-1144733943))), DataAccess.Connection)
+                ToolbarStatic01.Caption = CallerVerifier.GetString2(-1143381574) & DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143377310) & dRow(CallerVerifier.GetString2(-1144733943))), DataAccess.Connection)
 
                 If dRow(CallerVerifier.GetString2(-1144749336)) > 0 Then
-                    GetLookUpEdit07.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377372) & dRow(CallerVerifier.GetString2(-1144749336))), DataAccess.Connection, 30)
-                    GetArchivedCheckEdit.Checked = True
+                    LookUpEdit07.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377372) & dRow(CallerVerifier.GetString2(-1144749336))), DataAccess.Connection, 30)
+                    ArchivedCheckEdit.Checked = True
                     btnXZBook.Checked = True
                 Else
                     btnXZBook.Checked = False
@@ -169,43 +169,43 @@ Partial Public NotInheritable Class EntryEditorForm3
                     ' set at the reset above.
                     If DataAccess.CurrentReader.HasRows Then
                         DataAccess.CurrentReader.Read()
-                        GetCustomerLookUp.EditValue = DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118778))
+                        CustomerLookUp.EditValue = DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118778))
                         RemarksMemo.EditValue = DataAccess.CurrentReader(CallerVerifier.GetString2(-1143430034))
-                        GetNoteTextEdit.EditValue = DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287312))
+                        NoteTextEdit.EditValue = DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287312))
                     End If
                     AccountLookup.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377246) & dRow(CallerVerifier.GetString2(-1144749946))), DataAccess.Connection, 30)
                     ' Each option box is shown only when its linked id is positive. Its checked
                     ' state comes from a separate flag column, where any value above 0 means
                     ' checked.
-                    GetOptionCheck03.Visible = True
+                    OptionCheck03.Visible = True
                     If dRow(CallerVerifier.GetString2(-1144749396)) > 0 Then
-                        GetOptionCheck03.Checked = True
+                        OptionCheck03.Checked = True
                     Else
-                        GetOptionCheck03.Checked = False
+                        OptionCheck03.Checked = False
                     End If
                 Else
-                    GetOptionCheck03.Visible = False
+                    OptionCheck03.Visible = False
                 End If
 
                 If dRow(CallerVerifier.GetString2(-1144749946)) > 0 Then
-                    GetOptionCheck02.Visible = True
+                    OptionCheck02.Visible = True
                     If dRow(CallerVerifier.GetString2(-1144749465)) > 0 Then
-                        GetOptionCheck02.Checked = True
+                        OptionCheck02.Checked = True
                     Else
-                        GetOptionCheck02.Checked = False
+                        OptionCheck02.Checked = False
                     End If
                 Else
-                    GetOptionCheck02.Visible = False
+                    OptionCheck02.Visible = False
                 End If
 
                 If dRow(CallerVerifier.GetString2(-1144749988)) > 0 Then
-                    RegionLookup.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377246) & dRow(CallerVerifier.GetString2(-1144749988))), DataAccess.Connection, 30)
+                    RegionSearchLookup.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377246) & dRow(CallerVerifier.GetString2(-1144749988))), DataAccess.Connection, 30)
                     SupplierLookup.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377246) & dRow(CallerVerifier.GetString2(-1144749585))), DataAccess.Connection, 30)
-                    GetOptionCheck05.Visible = True
+                    OptionCheck05.Visible = True
                     If dRow(CallerVerifier.GetString2(-1144749505)) > 0 Then
-                        GetOptionCheck05.Checked = True
+                        OptionCheck05.Checked = True
                     Else
-                        GetOptionCheck05.Checked = False
+                        OptionCheck05.Checked = False
                     End If
 
                     sSQLstring = CallerVerifier.GetString2(-1143406838) & dRow(CallerVerifier.GetString2(-1144749988))
@@ -226,18 +226,18 @@ Partial Public NotInheritable Class EntryEditorForm3
                         If xdv > -1 Then FillLineSlot(xdv, Re2)
                     Next
                 Else
-                    GetOptionCheck05.Visible = False
+                    OptionCheck05.Visible = False
                 End If
 
                 If dRow(CallerVerifier.GetString2(-1144749585)) > 0 Then
-                    GetOptionCheck04.Visible = True
+                    OptionCheck04.Visible = True
                     If dRow(CallerVerifier.GetString2(-1144749068)) > 0 Then
-                        GetOptionCheck04.Checked = True
+                        OptionCheck04.Checked = True
                     Else
-                        GetOptionCheck04.Checked = False
+                        OptionCheck04.Checked = False
                     End If
                 Else
-                    GetOptionCheck04.Visible = False
+                    OptionCheck04.Visible = False
                 End If
             End If
         Catch ex As Exception
@@ -258,8 +258,8 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             If slotIndex = 1 Then
                 RegionNameEdit.Text = CStr(lineRow(CallerVerifier.GetString2(-1144123753)))
-                GetTextEdit33.EditValue = lineRow(CallerVerifier.GetString2(-1144212110))
-                GetTextEdit32.Text = CStr(lineRow(CallerVerifier.GetString2(-1143422278)))
+                TextEdit33.EditValue = lineRow(CallerVerifier.GetString2(-1144212110))
+                TextEdit32.Text = CStr(lineRow(CallerVerifier.GetString2(-1143422278)))
             ElseIf slotIndex = 2 Then
                 RegionCodeEdit.Text = CStr(lineRow(CallerVerifier.GetString2(-1144123753)))
                 CodeEdit.EditValue = lineRow(CallerVerifier.GetString2(-1144212110))

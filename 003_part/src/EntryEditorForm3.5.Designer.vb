@@ -12,9 +12,9 @@ Partial Public NotInheritable Class EntryEditorForm3
     Friend WithEvents _logMenuItem As BarButtonItem
     Friend WithEvents _closeButton As SimpleButton
     Friend WithEvents _closeLabel As LabelControl
-    Friend WithEvents _closeTextEdit As TextEdit
+    Friend WithEvents TextEdit10 As TextEdit
     Friend WithEvents _closeMenuItem As BarButtonItem
-    Friend WithEvents _closeNoteTextEdit As TextEdit
+    Friend WithEvents TextEdit11 As TextEdit
     Friend WithEvents _browseButton As SimpleButton
     Friend WithEvents _browseMenuItem As BarButtonItem
     Friend WithEvents _addButton As SimpleButton
@@ -26,30 +26,34 @@ Partial Public NotInheritable Class EntryEditorForm3
     Friend WithEvents _copyButton As SimpleButton
     Friend WithEvents _pasteButton As SimpleButton
     Friend WithEvents _undoButton As SimpleButton
-    Friend WithEvents _activeCheck As CheckEdit
-    Friend WithEvents _requiredCheck As CheckEdit
-    Friend WithEvents _lockedCheck As CheckEdit
-    Friend WithEvents _printCheck As CheckEdit
-    Friend WithEvents _exportCheck As CheckEdit
+    Friend WithEvents OptionCheck02 As CheckEdit
+    Friend WithEvents OptionCheck03 As CheckEdit
+    Friend WithEvents OptionCheck04 As CheckEdit
+    Friend WithEvents OptionCheck05 As CheckEdit
+    Friend WithEvents OptionCheck06 As CheckEdit
     Friend WithEvents _applyFilterButton As SimpleButton
     Friend WithEvents _applyMenuItem As BarButtonItem
-    Friend WithEvents _visibleCheck As CheckEdit
+    Friend WithEvents btnXZBook As CheckEdit
     Friend WithEvents _previousButton As SimpleButton
     Friend WithEvents _nextButton As SimpleButton
     Friend WithEvents _firstButton As SimpleButton
     Friend WithEvents _pageLabel As LabelControl
     Friend WithEvents _totalPagesLabel As LabelControl
-    Friend WithEvents _pageLookUp As LookUpEdit
+    Friend WithEvents LookUpEdit04 As LookUpEdit
     Friend WithEvents _pageInfoLabel As LabelControl
-    Friend WithEvents _pageTextEdit As TextEdit
+    Friend WithEvents TextEdit12 As TextEdit
     Friend WithEvents _moreSubItem As BarSubItem
     Friend WithEvents _moreMenuItemOne As BarButtonItem
     Friend WithEvents _moreMenuItemTwo As BarButtonItem
     Friend WithEvents _moreStatusItem As BarStaticItem
-    Friend WithEvents _summaryTextEditOne As TextEdit
-    Friend WithEvents _summaryTextEditTwo As TextEdit
-    Friend WithEvents _summaryTextEditThree As TextEdit
-    Friend WithEvents _summaryTextEditFour As TextEdit
-    Friend WithEvents _summaryTextEditFive As TextEdit
+    Friend WithEvents TextEdit13 As TextEdit
+    Friend WithEvents TextEdit14 As TextEdit
+    Friend WithEvents TextEdit15 As TextEdit
+    Friend WithEvents TextEdit16 As TextEdit
+    Friend WithEvents TextEdit17 As TextEdit
     Friend WithEvents _summaryLabel As LabelControl
+    Friend WithEvents LookUpEdit06 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpEdit07 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpEdit08 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ModeLookUp As DevExpress.XtraEditors.LookUpEdit
 End Class

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
 
             ' When the setting is missing, False is used and the box starts unchecked.
-            Me.GetActiveCheckEdit().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143417278), False))
+            Me.ActiveCheckEdit.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143417278), False))
             Dim customerFilter As String
             Dim regionFilter As String
             ' The saved filter is used only when it is non-empty and _allowEdit2 is set. Because
@@ -29,71 +29,71 @@ Partial Public NotInheritable Class EntryEditorForm3
                 ' One saved filter serves both the customer and account lookups, so both lists are
                 ' restricted the same way.
                 customerFilter = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143428137), String.Empty).ToString.Replace(";"c, ","c)
-                Me.GetCustomerLookUp().Tag = CallerVerifier.GetString2(-1143407624) & customerFilter & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                Me.CustomerLookUp.Tag = CallerVerifier.GetString2(-1143407624) & customerFilter & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
                 Me.AccountLookup().Tag = CallerVerifier.GetString2(-1143407624) & customerFilter & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
             Else
-                Me.GetCustomerLookUp().Tag = CallerVerifier.GetString2(-1143416570) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                Me.CustomerLookUp.Tag = CallerVerifier.GetString2(-1143416570) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
                 Me.AccountLookup().Tag = CallerVerifier.GetString2(-1143416570) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
             End If
-            GridHelper.BindSearchLookUpFromDatabase(Me.GetCustomerLookUp(), Me.GetCustomerLookUp().Properties.View, CStr(Me.GetCustomerLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(Me.CustomerLookUp, Me.CustomerLookUp.Properties.View, CStr(Me.CustomerLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(Me.AccountLookup(), Me.AccountLookup().Properties.View, CStr(Me.AccountLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, True, True)
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143408099), String.Empty).ToString.Length > 0 And Me._allowEdit2 Then
                 ' One saved filter serves both the region and supplier lookups, so both lists are
                 ' restricted the same way.
                 regionFilter = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143408099), String.Empty).ToString.Replace(";"c, ","c)
-                Me.RegionLookup().Tag = CallerVerifier.GetString2(-1143407624) & regionFilter & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                Me.RegionSearchLookup().Tag = CallerVerifier.GetString2(-1143407624) & regionFilter & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
                 Me.SupplierLookup().Tag = CallerVerifier.GetString2(-1143407624) & regionFilter & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
             Else
-                Me.RegionLookup().Tag = CallerVerifier.GetString2(-1143416570) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
+                Me.RegionSearchLookup().Tag = CallerVerifier.GetString2(-1143416570) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
                 Me.SupplierLookup().Tag = CallerVerifier.GetString2(-1143416570) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144341662)
             End If
-            GridHelper.BindSearchLookUpFromDatabase(Me.RegionLookup(), Me.RegionLookup().Properties.View, CStr(Me.RegionLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(Me.RegionSearchLookup(), Me.RegionSearchLookup().Properties.View, CStr(Me.RegionSearchLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, True, True)
             GridHelper.BindSearchLookUpFromDatabase(Me.SupplierLookup(), Me.SupplierLookup().Properties.View, CStr(Me.SupplierLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, True, True)
-            Me.GetStatusLookUp().Tag = CallerVerifier.GetString2(-1144284462) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284583), String.Empty, False) & CallerVerifier.GetString2(-1144284625)
-            GridHelper.BindLookUpFromFile(Me.GetStatusLookUp(), CStr(Me.GetStatusLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284666), String.Empty, False, CByte(12))
-            Me.GetCategoryLookUp().Tag = CallerVerifier.GetString2(-1144284462) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284583), String.Empty, False) & CallerVerifier.GetString2(-1144284625)
-            GridHelper.BindLookUpFromFile(Me.GetCategoryLookUp(), CStr(Me.GetCategoryLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284666), String.Empty, False, CByte(12))
-            Me.GetTypeLookUp().Tag = CallerVerifier.GetString2(-1143376831) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144738307), String.Empty, False) & CallerVerifier.GetString2(-1143376442)
-            GridHelper.BindLookUpFromFile(Me.GetTypeLookUp(), CStr(Me.GetTypeLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144887255), String.Empty, False, CByte(12))
-            Me.GetChannelLookUp().Tag = CallerVerifier.GetString2(-1143376457) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144285098), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1144285145)
-            GridHelper.BindLookUpFromFile(Me.GetChannelLookUp(), CStr(Me.GetChannelLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144285168), CallerVerifier.GetString2(-1143376261), False, CByte(12))
+            Me.StatusLookUp.Tag = CallerVerifier.GetString2(-1144284462) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284583), String.Empty, False) & CallerVerifier.GetString2(-1144284625)
+            GridHelper.BindLookUpFromFile(Me.StatusLookUp, CStr(Me.StatusLookUp.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284666), String.Empty, False, CByte(12))
+            Me.CategoryLookUp.Tag = CallerVerifier.GetString2(-1144284462) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284583), String.Empty, False) & CallerVerifier.GetString2(-1144284625)
+            GridHelper.BindLookUpFromFile(Me.CategoryLookUp, CStr(Me.CategoryLookUp.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284666), String.Empty, False, CByte(12))
+            Me.TypeLookUp.Tag = CallerVerifier.GetString2(-1143376831) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144738307), String.Empty, False) & CallerVerifier.GetString2(-1143376442)
+            GridHelper.BindLookUpFromFile(Me.TypeLookUp, CStr(Me.TypeLookUp.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144887255), String.Empty, False, CByte(12))
+            Me.ChannelLookUp.Tag = CallerVerifier.GetString2(-1143376457) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144285098), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1144285145)
+            GridHelper.BindLookUpFromFile(Me.ChannelLookUp, CStr(Me.ChannelLookUp.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144285168), CallerVerifier.GetString2(-1143376261), False, CByte(12))
             Me.RegionLookup.Tag = CallerVerifier.GetString2(-1144284746) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284923), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144284908)
             GridHelper.BindLookUpFromFile(Me.RegionLookup, CStr(Me.RegionLookup.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144284467), CallerVerifier.GetString2(-1144118350), False, CByte(12))
             ' This query text also contains the application data folder name, so it changes with
             ' that folder.
-            Me.GetLookUpEdit07().Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit07(), CStr(Me.GetLookUpEdit07().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, CByte(12))
+            Me.LookUpEdit07.Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit07, CStr(Me.LookUpEdit07.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, CByte(12))
             ' These four unit lookups share one query text and differ only in which control they
             ' fill.
-            Me.GetUnitLookUp().Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
-            GridHelper.BindLookUpFromFile(Me.GetUnitLookUp(), CStr(Me.GetUnitLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
-            Me.GetLookUpEdit06().Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit06(), CStr(Me.GetLookUpEdit06().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
-            Me.GetLookUpEdit04().Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit04(), CStr(Me.GetLookUpEdit04().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
-            Me.GetLookUpEdit02().Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit02(), CStr(Me.GetLookUpEdit02().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
+            Me.UnitLookUp.Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
+            GridHelper.BindLookUpFromFile(Me.UnitLookUp, CStr(Me.UnitLookUp.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
+            Me.LookUpEdit06.Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit06, CStr(Me.LookUpEdit06.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
+            Me.LookUpEdit04.Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit04, CStr(Me.LookUpEdit04.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
+            Me.LookUpEdit02.Tag = CallerVerifier.GetString2(-1143376344) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592265), String.Empty, False) & CallerVerifier.GetString2(-1143375941)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit02, CStr(Me.LookUpEdit02.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144863730), String.Empty, False, CByte(12))
             ' These four lookups share one query text, and each is bound separately.
-            Me.GetOwnerLookUp().Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(Me.GetOwnerLookUp(), CStr(Me.GetOwnerLookUp().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
-            Me.GetLookUpEdit05().Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit05(), CStr(Me.GetLookUpEdit05().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
-            Me.GetLookUpEdit03().Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit03(), CStr(Me.GetLookUpEdit03().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
-            Me.GetLookUpEdit08().Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(Me.GetLookUpEdit08(), CStr(Me.GetLookUpEdit08().Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
+            Me.OwnerLookUp.Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(Me.OwnerLookUp, CStr(Me.OwnerLookUp.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
+            Me.LookUpEdit05.Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit05, CStr(Me.LookUpEdit05.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
+            Me.LookUpEdit03.Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit03, CStr(Me.LookUpEdit03.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
+            Me.LookUpEdit08.Tag = CallerVerifier.GetString2(-1143375980) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144592358), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(Me.LookUpEdit08, CStr(Me.LookUpEdit08.Tag), CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144223305), String.Empty, False, CByte(12))
             ' Product, supplier and warehouse searches share one query text and one bind setup.
-            Me.GetProductSearch().Tag = CallerVerifier.GetString2(-1143425628) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1143425391), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(Me.GetProductSearch(), Me.GetProductSearch().Properties.View, CStr(Me.GetProductSearch().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
-            Me.GetSupplierSearch().Tag = CallerVerifier.GetString2(-1143425628) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1143425391), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(Me.GetSupplierSearch(), Me.GetSupplierSearch().Properties.View, CStr(Me.GetSupplierSearch().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
-            Me.GetWarehouseSearch().Tag = CallerVerifier.GetString2(-1143425628) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1143425391), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(Me.GetWarehouseSearch(), Me.GetWarehouseSearch().Properties.View, CStr(Me.GetWarehouseSearch().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
-            Me.GetDefaultLookUp().Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(Me.GetDefaultLookUp(), CStr(Me.GetDefaultLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, CByte(12))
+            Me.ProductSearch.Tag = CallerVerifier.GetString2(-1143425628) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1143425391), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(Me.ProductSearch, Me.ProductSearch.Properties.View, CStr(Me.ProductSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            Me.SupplierSearch.Tag = CallerVerifier.GetString2(-1143425628) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1143425391), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(Me.SupplierSearch, Me.SupplierSearch.Properties.View, CStr(Me.SupplierSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            Me.WarehouseSearch.Tag = CallerVerifier.GetString2(-1143425628) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1143425391), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(Me.WarehouseSearch, Me.WarehouseSearch.Properties.View, CStr(Me.WarehouseSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            Me.DefaultLookUp.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(Me.DefaultLookUp, CStr(Me.DefaultLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, CByte(12))
             ' A preset value is applied only when the default has a value, and only after the bind
             ' above, so that the value can match a list entry. Otherwise the lookup is left empty.
-            If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then GridHelper.SetLookUpEditValue(Me.GetDefaultLookUp(), CStr(InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.Value), False)
+            If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then GridHelper.SetLookUpEditValue(Me.DefaultLookUp, CStr(InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.Value), False)
 
         Catch ex As Exception
             ' Any failure stops the method at that step, so every lookup after the failing one
@@ -116,14 +116,14 @@ Partial Public NotInheritable Class EntryEditorForm3
                 Dim recordId As String
                 ' DBNull cannot be converted with CStr, so an empty selection is sent to the
                 ' detail form as "-1".
-                If (Me.GetStatusLookUp().EditValue Is DBNull.Value) Then
+                If (Me.StatusLookUp.EditValue Is DBNull.Value) Then
                     recordId = CStr(-1)
                 Else
-                    recordId = CStr(Me.GetStatusLookUp().EditValue)
+                    recordId = CStr(Me.StatusLookUp.EditValue)
                 End If
 
                 ' The lookup itself is passed along with the id of the entry selected in it.
-                Dim detailForm As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.GetStatusLookUp(), Nothing)
+                Dim detailForm As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.StatusLookUp, Nothing)
                 ' Adding it as an owned form keeps it above this form, and it closes together with
                 ' this form.
                 AddOwnedForm(detailForm)
@@ -145,13 +145,13 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' not sent again.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144822349)) = False Then
                 Dim recordId As String
-                If (Me.GetCategoryLookUp().EditValue Is DBNull.Value) Then
+                If (Me.CategoryLookUp.EditValue Is DBNull.Value) Then
                     recordId = CStr(-1)
                 Else
-                    recordId = CStr(Me.GetCategoryLookUp().EditValue)
+                    recordId = CStr(Me.CategoryLookUp.EditValue)
                 End If
 
-                Dim detailForm As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.GetCategoryLookUp(), Nothing)
+                Dim detailForm As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.CategoryLookUp, Nothing)
                 AddOwnedForm(detailForm)
                 detailForm.Show()
             End If
@@ -169,13 +169,13 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144821763)) = False Then
                 Dim recordId As String
-                If (Me.GetTypeLookUp().EditValue Is DBNull.Value) Then
+                If (Me.TypeLookUp.EditValue Is DBNull.Value) Then
                     recordId = CStr(-1)
                 Else
-                    recordId = CStr(Me.GetTypeLookUp().EditValue)
+                    recordId = CStr(Me.TypeLookUp.EditValue)
                 End If
 
-                Dim parameterForm As New ParameterListForm(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.GetTypeLookUp())
+                Dim parameterForm As New ParameterListForm(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.TypeLookUp)
                 AddOwnedForm(parameterForm)
                 parameterForm.Show()
             End If
@@ -194,23 +194,23 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' Each mode sets its own label text and colour and reads its own pair of saved
             ' settings. Any other mode value leaves the label, LookUpEdit07 and the archived check
             ' unchanged.
-            If Me.GetModeLookUp().EditValue = 1 Then
-                Me.GetNameLabel().Text = CallerVerifier.GetString2(-1143409797)
-                Me.GetNameLabel().ForeColor = Color.Blue
+            If Me.ModeLookUp.EditValue = 1 Then
+                Me.NameLabel.Text = CallerVerifier.GetString2(-1143409797)
+                Me.NameLabel.ForeColor = Color.Blue
                 ' The saved value is applied without validation, so an entry missing from the list
                 ' leaves LookUpEdit07 as SetLookUpEditValue handles it.
-                GridHelper.SetLookUpEditValue(Me.GetLookUpEdit07(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431130), String.Empty)), False)
-                Me.GetArchivedCheckEdit().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431164), False))
-            ElseIf Me.GetModeLookUp().EditValue = 2 Then
-                Me.GetNameLabel().Text = CallerVerifier.GetString2(-1144168647)
-                Me.GetNameLabel().ForeColor = Color.Red
-                GridHelper.SetLookUpEditValue(Me.GetLookUpEdit07(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430658), String.Empty)), False)
-                Me.GetArchivedCheckEdit().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430692), False))
-            ElseIf Me.GetModeLookUp().EditValue = 3 Then
-                Me.GetNameLabel().Text = CallerVerifier.GetString2(-1143420260)
-                Me.GetNameLabel().ForeColor = Color.Green
-                GridHelper.SetLookUpEditValue(Me.GetLookUpEdit07(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430730), String.Empty)), False)
-                Me.GetArchivedCheckEdit().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430762), False))
+                GridHelper.SetLookUpEditValue(Me.LookUpEdit07, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431130), String.Empty)), False)
+                Me.ArchivedCheckEdit.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143431164), False))
+            ElseIf Me.ModeLookUp.EditValue = 2 Then
+                Me.NameLabel.Text = CallerVerifier.GetString2(-1144168647)
+                Me.NameLabel.ForeColor = Color.Red
+                GridHelper.SetLookUpEditValue(Me.LookUpEdit07, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430658), String.Empty)), False)
+                Me.ArchivedCheckEdit.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430692), False))
+            ElseIf Me.ModeLookUp.EditValue = 3 Then
+                Me.NameLabel.Text = CallerVerifier.GetString2(-1143420260)
+                Me.NameLabel.ForeColor = Color.Green
+                GridHelper.SetLookUpEditValue(Me.LookUpEdit07, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430730), String.Empty)), False)
+                Me.ArchivedCheckEdit.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143430762), False))
             End If
 
         Catch ex As Exception
@@ -235,10 +235,10 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             ' Returns before querying when the type lookup has no valid value, so no query is
             ' built from an empty selection.
-            If GridHelper.ValidateLookUpEdit(Me.GetTypeLookUp(), String.Empty, False, False) = False Then Exit Sub
-            Dim linkedValue As String = DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143376127) & Me.GetTypeLookUp().EditValue & CallerVerifier.GetString2(-1144101247)), DataAccess.Connection)
+            If GridHelper.ValidateLookUpEdit(Me.TypeLookUp, String.Empty, False, False) = False Then Exit Sub
+            Dim linkedValue As String = DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143376127) & Me.TypeLookUp.EditValue & CallerVerifier.GetString2(-1144101247)), DataAccess.Connection)
             ' An empty result keeps the current category and does not clear it.
-            If linkedValue.Length > 0 Then Me.GetCategoryLookUp().EditValue = linkedValue
+            If linkedValue.Length > 0 Then Me.CategoryLookUp.EditValue = linkedValue
         Catch
 
         End Try
@@ -254,8 +254,8 @@ Partial Public NotInheritable Class EntryEditorForm3
             If Me._isDeleted Then Exit Sub
 
             ' Returns before querying when the channel lookup has no valid value.
-            If GridHelper.ValidateLookUpEdit(Me.GetChannelLookUp(), String.Empty, False, False) = False Then Exit Sub
-            Dim linkedValue As String = DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143375653) & Me.GetChannelLookUp().EditValue & CallerVerifier.GetString2(-1144101247)), DataAccess.Connection)
+            If GridHelper.ValidateLookUpEdit(Me.ChannelLookUp, String.Empty, False, False) = False Then Exit Sub
+            Dim linkedValue As String = DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143375653) & Me.ChannelLookUp.EditValue & CallerVerifier.GetString2(-1144101247)), DataAccess.Connection)
             ' An empty result clears the region to DBNull. In RefreshLinkedEditor an empty result
             ' leaves the category as it was.
             If linkedValue.Length > 0 Then
@@ -276,13 +276,13 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144892014)) = False Then
                 Dim recordId As String
-                If (Me.GetChannelLookUp().EditValue Is DBNull.Value) Then
+                If (Me.ChannelLookUp.EditValue Is DBNull.Value) Then
                     recordId = CStr(-1)
                 Else
-                    recordId = CStr(Me.GetChannelLookUp().EditValue)
+                    recordId = CStr(Me.ChannelLookUp.EditValue)
                 End If
 
-                Dim listForm As New RecordListForm(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.GetChannelLookUp())
+                Dim listForm As New RecordListForm(CallerVerifier.GetString2(-1144124964), "", recordId, True, True, True, Me.ChannelLookUp)
                 AddOwnedForm(listForm)
                 listForm.Show()
             End If

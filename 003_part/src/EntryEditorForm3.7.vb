@@ -11,13 +11,13 @@ Partial Public NotInheritable Class EntryEditorForm3
                 Dim selectedValue As String
 
                 ' A DBNull selection is passed on as "-1", because selectedValue is a String.
-                If GetRegionLookUp.EditValue Is DBNull.Value Then
+                If RegionLookUp.EditValue Is DBNull.Value Then
                     selectedValue = -1
                 Else
-                    selectedValue = GetRegionLookUp.EditValue
+                    selectedValue = RegionLookUp.EditValue
                 End If
 
-                Dim frmmtk = New CodeGridForm(CallerVerifier.GetString2(-1144124964), String.Empty, selectedValue, True, True, True, GetRegionLookUp, Nothing)
+                Dim frmmtk = New CodeGridForm(CallerVerifier.GetString2(-1144124964), String.Empty, selectedValue, True, True, True, RegionLookUp, Nothing)
                 ' Because the form is owned, it is minimised and closed together with this window.
                 AddOwnedForm(frmmtk)
                 frmmtk.Show()
@@ -32,26 +32,26 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             ' Hides the first column and sizes the popup to its contents. Errors, such as the view
             ' having no columns yet, are ignored.
-            GetProductSearch.Properties.View.Columns(0).Visible = False
-            GetProductSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
-            GetProductSearch.Properties.View.BestFitColumns()
+            ProductSearch.Properties.View.Columns(0).Visible = False
+            ProductSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            ProductSearch.Properties.View.BestFitColumns()
         Catch
         End Try
     End Sub
     Private Sub ConfigureSecondLookup(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            GetSupplierSearch.Properties.View.Columns(0).Visible = False
-            GetSupplierSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
-            GetSupplierSearch.Properties.View.BestFitColumns()
+            SupplierSearch.Properties.View.Columns(0).Visible = False
+            SupplierSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            SupplierSearch.Properties.View.BestFitColumns()
         Catch
         End Try
     End Sub
 
     Private Sub ConfigureThirdLookup(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            GetWarehouseSearch.Properties.View.Columns(0).Visible = False
-            GetWarehouseSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
-            GetWarehouseSearch.Properties.View.BestFitColumns()
+            WarehouseSearch.Properties.View.Columns(0).Visible = False
+            WarehouseSearch.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            WarehouseSearch.Properties.View.BestFitColumns()
         Catch
         End Try
     End Sub
@@ -68,28 +68,28 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub OnAmountChanged2(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit29.EditValue = 0 Then
-            GetTextEdit29.ForeColor = Color.Red
+        If TextEdit29.EditValue = 0 Then
+            TextEdit29.ForeColor = Color.Red
         Else
-            GetTextEdit29.ForeColor = Color.Black
+            TextEdit29.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
 
     Private Sub OnAmountChanged3(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit27.EditValue = 0 Then
-            GetTextEdit27.ForeColor = Color.Red
+        If TextEdit27.EditValue = 0 Then
+            TextEdit27.ForeColor = Color.Red
         Else
-            GetTextEdit27.ForeColor = Color.Black
+            TextEdit27.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
 
     Private Sub OnAmountChanged4(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit25.EditValue = 0 Then
-            GetTextEdit25.ForeColor = Color.Red
+        If TextEdit25.EditValue = 0 Then
+            TextEdit25.ForeColor = Color.Red
         Else
-            GetTextEdit25.ForeColor = Color.Black
+            TextEdit25.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
@@ -104,58 +104,58 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub OnAmountChanged6(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit21.EditValue = 0 Then
-            GetTextEdit21.ForeColor = Color.Red
+        If TextEdit21.EditValue = 0 Then
+            TextEdit21.ForeColor = Color.Red
         Else
-            GetTextEdit21.ForeColor = Color.Black
+            TextEdit21.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
 
     Private Sub OnAmountChanged7(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit19.EditValue = 0 Then
-            GetTextEdit19.ForeColor = Color.Red
+        If TextEdit19.EditValue = 0 Then
+            TextEdit19.ForeColor = Color.Red
         Else
-            GetTextEdit19.ForeColor = Color.Black
+            TextEdit19.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
 
     Private Sub OnAmountChanged8(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit17.EditValue = 0 Then
-            GetTextEdit17.ForeColor = Color.Red
+        If TextEdit17.EditValue = 0 Then
+            TextEdit17.ForeColor = Color.Red
         Else
-            GetTextEdit17.ForeColor = Color.Black
+            TextEdit17.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
 
     Private Sub OnAmountChanged9(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit15.EditValue = 0 Then
-            GetTextEdit15.ForeColor = Color.Red
+        If TextEdit15.EditValue = 0 Then
+            TextEdit15.ForeColor = Color.Red
         Else
-            GetTextEdit15.ForeColor = Color.Black
+            TextEdit15.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
 
     Private Sub OnAmountChanged10(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GetTextEdit13.EditValue = 0 Then
-            GetTextEdit13.ForeColor = Color.Red
+        If TextEdit13.EditValue = 0 Then
+            TextEdit13.ForeColor = Color.Red
         Else
-            GetTextEdit13.ForeColor = Color.Black
+            TextEdit13.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
     Private Sub OpenLookupPopup1(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetProductSearch.ShowPopup()
+        ProductSearch.ShowPopup()
     End Sub
     Private Sub OpenLookupPopup2(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetSupplierSearch.ShowPopup()
+        SupplierSearch.ShowPopup()
     End Sub
 
     Private Sub OpenLookupPopup3(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetWarehouseSearch.ShowPopup()
+        WarehouseSearch.ShowPopup()
     End Sub
     Private Sub HideLookupKeyColumn(ByVal sender As Object, ByVal e As System.EventArgs)
         ItemLookup.Properties.View.Columns(0).Visible = False
@@ -172,50 +172,50 @@ Partial Public NotInheritable Class EntryEditorForm3
             If Not GridHelper.ValidateSearchLookUpEdit(ItemLookup, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144281064)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetStatusLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375720)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetCategoryLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375813)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetTypeLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(TypeLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375420)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
-            If Not GridHelper.ValidateSearchLookUpEdit(GetProductSearch, String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143425257)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
-            If Not GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch, String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143424840)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
             If _activeRowIndex = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375467)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
-            ' The archived check box makes GetLookUpEdit07 required. With plain And, both sides
+            ' The archived check box makes LookUpEdit07 required. With plain And, both sides
             ' are always evaluated.
-            If Not GridHelper.ValidateLookUpEdit(GetLookUpEdit07, String.Empty, False, False) And GetArchivedCheckEdit.Checked Then
+            If Not GridHelper.ValidateLookUpEdit(LookUpEdit07, String.Empty, False, False) And ArchivedCheckEdit.Checked Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143415061)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
             If PaymentTypeEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Then
-                If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143415242)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                 End If
             End If
-            If GetNoteTextEdit.EditValue > 0 Then
+            If NoteTextEdit.EditValue > 0 Then
                 If AccountEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Or RemarksEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Then
-                    If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                    If Not GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143427805)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                     End If
                 End If
             End If
             If SupplierContactEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Or SupplierEdit.EditValue.ToString = CallerVerifier.GetString2(-1144116718) Then
-                If Not GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143422377)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                 End If
             End If
             ' With plain Or, every condition here is evaluated, and any one of them failing shows
             ' the same message.
-            If DescriptionEdit.Text.Length = 0 Or GetNoteTextBox.EditValue = 0 Or
-                Not GridHelper.ValidateLookUpEdit(GetUnitLookUp, String.Empty, False, False) Or Not GridHelper.ValidateLookUpEdit(GetOwnerLookUp, String.Empty, False, False) Then
+            If DescriptionEdit.Text.Length = 0 Or NoteTextBox.EditValue = 0 Or
+                Not GridHelper.ValidateLookUpEdit(UnitLookUp, String.Empty, False, False) Or Not GridHelper.ValidateLookUpEdit(OwnerLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375194)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
             ' An approval level of 0 skips the zero-amount rule, and the rule applies only while
@@ -239,17 +239,17 @@ Partial Public NotInheritable Class EntryEditorForm3
             End If
             ' Each of these checks runs only when its search lookup has a value. It then rejects
             ' the entry if the paired edit's Tag equals the shared constant.
-            If GridHelper.ValidateSearchLookUpEdit(GetProductSearch, String.Empty, False, False) Then
-                If GetQuantityTextBox.Tag = CallerVerifier.GetString2(-1144099316) Then
+            If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
+                If QuantityTextBox.Tag = CallerVerifier.GetString2(-1144099316) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143374420), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                 End If
             End If
-            If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch, String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
                 If ContactEdit.Tag = CallerVerifier.GetString2(-1144099316) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143374471), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                 End If
             End If
-            If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch, String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
                 If DiscountEdit.Tag = CallerVerifier.GetString2(-1144099316) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143374538), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
                 End If
@@ -296,7 +296,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                         taxRate = lineRow(_alternateKeyColumn)
                     End If
 
-                    If GetActiveCheckEdit.Checked Then
+                    If ActiveCheckEdit.Checked Then
                         ' When prices include tax, this sums each line's pre-tax part, not its
                         ' tax. Example: 110 at a rate of 10 adds 110 / 1.10 = 100.00.
                         taxTotal = taxTotal + Math.Round(_targetEdit.EditValue / (1 + (taxRate / 100)), 2, MidpointRounding.AwayFromZero)
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' Both branches end with the same three fields. Example: one line of 110 at 10% with
             ' tax included gives AreaEdit 110, BranchEdit 100, NetAmountEdit 10. One line of 100
             ' at 10% without it gives BranchEdit 100, NetAmountEdit 10, AreaEdit 110.
-            If GetActiveCheckEdit.Checked Then
+            If ActiveCheckEdit.Checked Then
                 AreaEdit.EditValue = grossTotal
                 BranchEdit.EditValue = taxTotal
                 NetAmountEdit.EditValue = AreaEdit.EditValue - BranchEdit.EditValue
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             If _isDeleted Then Exit Sub
             ' The header text, approval level and pending count are cleared before the selection
             ' check. An empty selection therefore leaves them at their reset values.
-            GetInputTextBox02.Text = ""
+            InputTextBox02.Text = ""
             _approvalLevel = 0
             _pendingCount = 0
             If Not GridHelper.ValidateSearchLookUpEdit(ItemLookup, String.Empty, False, False) Then Exit Sub
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 reader.Read()
                 Mode = reader(CallerVerifier.GetString2(-1144295311))
                 _approvalLevel = reader(CallerVerifier.GetString2(-1143374229))
-                GetInputTextBox02.Text = Format(reader(CallerVerifier.GetString2(-1143429975)), CallerVerifier.GetString2(-1144105114)) + CallerVerifier.GetString2(-1144118488) + reader(CallerVerifier.GetString2(-1144833012)) _
+                InputTextBox02.Text = Format(reader(CallerVerifier.GetString2(-1143429975)), CallerVerifier.GetString2(-1144105114)) + CallerVerifier.GetString2(-1144118488) + reader(CallerVerifier.GetString2(-1144833012)) _
                 + CallerVerifier.GetString2(-1144118488) + reader(CallerVerifier.GetString2(-1144374720))
                 ' _pendingCount is taken from its column only when this other column is non-zero.
                 ' Otherwise it stays 0.

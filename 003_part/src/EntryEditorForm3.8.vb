@@ -32,7 +32,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             End If
             ' The suffix is appended after the base caption is chosen, so it must stay after the
             ' branches above or it would be overwritten.
-            If GetActiveCheckEdit().Checked Then Caption = Caption + CallerVerifier.GetString2(-1143027923)
+            If ActiveCheckEdit.Checked Then Caption = Caption + CallerVerifier.GetString2(-1143027923)
         Catch
         Finally
             ' SyncLineEdits runs even when building the caption throws, because the empty Catch
@@ -57,29 +57,29 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' Each type also takes its tag from a different control, so the order of these
             ' branches must match the item types.
             If AccountEdit().EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
+                If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
                     ' If the search's EditValue is Nothing, ToString throws here and the outer
                     ' handler reports it. An empty string instead skips the assignment, and
                     ' FirstItemId keeps whatever it held.
-                    If (GetProductSearch().EditValue).ToString.Length > 0 Then
-                        FirstItemId = GetProductSearch().EditValue
+                    If (ProductSearch.EditValue).ToString.Length > 0 Then
+                        FirstItemId = ProductSearch.EditValue
                         ' Through late binding, a Tag of Nothing converts to 0 and triggers the
                         ' database fallback. A non-numeric Tag throws and goes to the outer
                         ' handler.
-                        FirstTag = GetQuantityTextBox().Tag
+                        FirstTag = QuantityTextBox.Tag
                     End If
                 End If
             ElseIf AccountEdit().EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
-                    If (GetSupplierSearch().EditValue).ToString.Length > 0 Then
-                        FirstItemId = GetSupplierSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
+                    If (SupplierSearch.EditValue).ToString.Length > 0 Then
+                        FirstItemId = SupplierSearch.EditValue
                         FirstTag = ContactEdit().Tag
                     End If
                 End If
             ElseIf AccountEdit().EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
-                    If (GetWarehouseSearch().EditValue).ToString.Length > 0 Then
-                        FirstItemId = GetWarehouseSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
+                    If (WarehouseSearch.EditValue).ToString.Length > 0 Then
+                        FirstItemId = WarehouseSearch.EditValue
                         FirstTag = DiscountEdit().Tag
                     End If
                 End If
@@ -150,23 +150,23 @@ Partial Public NotInheritable Class EntryEditorForm3
             If RemarksEdit().Text = String.Empty Then Exit Sub
             RateIndex = 0
             If RemarksEdit().EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
-                    If (GetProductSearch().EditValue).ToString.Length > 0 Then
-                        SecondItemId = GetProductSearch().EditValue
-                        RateIndex = GetQuantityTextBox().Tag
+                If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
+                    If (ProductSearch.EditValue).ToString.Length > 0 Then
+                        SecondItemId = ProductSearch.EditValue
+                        RateIndex = QuantityTextBox.Tag
                     End If
                 End If
             ElseIf RemarksEdit().EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
-                    If (GetSupplierSearch().EditValue).ToString.Length > 0 Then
-                        SecondItemId = GetSupplierSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
+                    If (SupplierSearch.EditValue).ToString.Length > 0 Then
+                        SecondItemId = SupplierSearch.EditValue
                         RateIndex = ContactEdit().Tag
                     End If
                 End If
             ElseIf RemarksEdit().EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
-                    If (GetWarehouseSearch().EditValue).ToString.Length > 0 Then
-                        SecondItemId = GetWarehouseSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
+                    If (WarehouseSearch.EditValue).ToString.Length > 0 Then
+                        SecondItemId = WarehouseSearch.EditValue
                         RateIndex = DiscountEdit().Tag
                     End If
                 End If
@@ -214,23 +214,23 @@ Partial Public NotInheritable Class EntryEditorForm3
             If SupplierContactEdit().Text = String.Empty Then Exit Sub
             HeaderCount = 0
             If SupplierContactEdit().EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
-                    If (GetProductSearch().EditValue).ToString.Length > 0 Then
-                        ThirdItemId = GetProductSearch().EditValue
-                        HeaderCount = GetQuantityTextBox().Tag
+                If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
+                    If (ProductSearch.EditValue).ToString.Length > 0 Then
+                        ThirdItemId = ProductSearch.EditValue
+                        HeaderCount = QuantityTextBox.Tag
                     End If
                 End If
             ElseIf SupplierContactEdit().EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
-                    If (GetSupplierSearch().EditValue).ToString.Length > 0 Then
-                        ThirdItemId = GetSupplierSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
+                    If (SupplierSearch.EditValue).ToString.Length > 0 Then
+                        ThirdItemId = SupplierSearch.EditValue
                         HeaderCount = ContactEdit().Tag
                     End If
                 End If
             ElseIf SupplierContactEdit().EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
-                    If (GetWarehouseSearch().EditValue).ToString.Length > 0 Then
-                        ThirdItemId = GetWarehouseSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
+                    If (WarehouseSearch.EditValue).ToString.Length > 0 Then
+                        ThirdItemId = WarehouseSearch.EditValue
                         HeaderCount = DiscountEdit().Tag
                     End If
                 End If
@@ -278,23 +278,23 @@ Partial Public NotInheritable Class EntryEditorForm3
             If SupplierEdit().Text = String.Empty Then Exit Sub
             FourthTag = 0
             If SupplierEdit().EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
-                    If (GetProductSearch().EditValue).ToString.Length > 0 Then
-                        FourthItemId = GetProductSearch().EditValue
-                        FourthTag = GetQuantityTextBox().Tag
+                If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
+                    If (ProductSearch.EditValue).ToString.Length > 0 Then
+                        FourthItemId = ProductSearch.EditValue
+                        FourthTag = QuantityTextBox.Tag
                     End If
                 End If
             ElseIf SupplierEdit().EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
-                    If (GetSupplierSearch().EditValue).ToString.Length > 0 Then
-                        FourthItemId = GetSupplierSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
+                    If (SupplierSearch.EditValue).ToString.Length > 0 Then
+                        FourthItemId = SupplierSearch.EditValue
                         FourthTag = ContactEdit().Tag
                     End If
                 End If
             ElseIf SupplierEdit().EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
-                    If (GetWarehouseSearch().EditValue).ToString.Length > 0 Then
-                        FourthItemId = GetWarehouseSearch().EditValue
+                If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
+                    If (WarehouseSearch.EditValue).ToString.Length > 0 Then
+                        FourthItemId = WarehouseSearch.EditValue
                         FourthTag = DiscountEdit().Tag
                     End If
                 End If

@@ -7,7 +7,7 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Private Sub LoadSelectedRecord()
         Try
-            If GetGroupSelector().Text = String.Empty Then Exit Sub
+            If GroupSelector.Text = String.Empty Then Exit Sub
             ' DisplayMode and BatchNumber are reset on every load. A zero BatchNumber is what lets
             ' the database value on the read below fill it in when the selected control's Tag gave
             ' none.
@@ -16,31 +16,31 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' EditValue is compared with a number under late binding. Values 1, 2 and 3 each pick
             ' one lookup and the control whose Tag holds its value; any other value leaves through
             ' the Else.
-            If GetGroupSelector().EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
+            If GroupSelector.EditValue = 1 Then
+                If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
                     ' The length check makes an EditValue whose text is empty skip the id and
                     ' BatchNumber assignments.
-                    If GetProductSearch().EditValue.ToString.Length > 0 Then
+                    If ProductSearch.EditValue.ToString.Length > 0 Then
                         ' The lookup's EditValue is converted implicitly to Integer. A value that
                         ' does not convert throws into the outer Catch.
-                        _rowIndex = (GetProductSearch().EditValue)
+                        _rowIndex = (ProductSearch.EditValue)
                         ' Reads the Tag that LoadPrimaryDetails stored from the database. If the
                         ' Tag does not convert, CInt throws, the outer Catch shows the alert, and
                         ' the Finally still runs.
-                        BatchNumber = CInt(GetQuantityTextBox().Tag)
+                        BatchNumber = CInt(QuantityTextBox.Tag)
                     End If
                 End If
-            ElseIf GetGroupSelector().EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
-                    If GetSupplierSearch().EditValue.ToString.Length > 0 Then
-                        _rowIndex = (GetSupplierSearch().EditValue)
+            ElseIf GroupSelector.EditValue = 2 Then
+                If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
+                    If SupplierSearch.EditValue.ToString.Length > 0 Then
+                        _rowIndex = (SupplierSearch.EditValue)
                         BatchNumber = CInt(ContactEdit().Tag)
                     End If
                 End If
-            ElseIf GetGroupSelector().EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
-                    If GetWarehouseSearch().EditValue.ToString.Length > 0 Then
-                        _rowIndex = (GetWarehouseSearch().EditValue)
+            ElseIf GroupSelector.EditValue = 3 Then
+                If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
+                    If WarehouseSearch.EditValue.ToString.Length > 0 Then
+                        _rowIndex = (WarehouseSearch.EditValue)
                         BatchNumber = CInt(DiscountEdit().Tag)
                     End If
                 End If
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     If BatchNumber = 0 Then BatchNumber = spt(CallerVerifier.GetString2(-1144354951))
                     ' A DBNull column gives an empty ToString, so it clears the setup editor to
                     ' DBNull. A non-numeric value makes Integer.Parse throw into the inner Catch.
-                    If spt(CallerVerifier.GetString2(-1143020574)).ToString.Length = 0 Then GetSetupEdit().EditValue = DBNull.Value Else GetSetupEdit().EditValue = Integer.Parse(spt(CallerVerifier.GetString2(-1143020574)))
+                    If spt(CallerVerifier.GetString2(-1143020574)).ToString.Length = 0 Then SetupEdit.EditValue = DBNull.Value Else SetupEdit.EditValue = Integer.Parse(spt(CallerVerifier.GetString2(-1143020574)))
                 Catch
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144293771)), 10000)
                 End Try
@@ -131,13 +131,13 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' both as they were before this call.
             If _flagOne = 1 Then
                 _alternateKeyColumn = CallerVerifier.GetString2(-1144125052)
-                GetInfoLabel03().Text = CallerVerifier.GetString2(-1144910318)
+                InfoLabel03.Text = CallerVerifier.GetString2(-1144910318)
             ElseIf _flagOne = 2 Then
                 _alternateKeyColumn = CallerVerifier.GetString2(-1144293521)
-                GetInfoLabel03().Text = CallerVerifier.GetString2(-1144909898)
+                InfoLabel03.Text = CallerVerifier.GetString2(-1144909898)
             ElseIf _flagOne = 3 Then
                 _alternateKeyColumn = CallerVerifier.GetString2(-1144293512)
-                GetInfoLabel03().Text = CallerVerifier.GetString2(-1144909955)
+                InfoLabel03.Text = CallerVerifier.GetString2(-1144909955)
             End If
 
         Catch ex As Exception
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
             ' LoadSelectedRecord resets BatchNumber to zero at its start, so a value set here
             ' lasts only until the next load.
-            If GetGroupSelector().EditValue = r Then BatchNumber = rt
+            If GroupSelector.EditValue = r Then BatchNumber = rt
             If AccountEdit().EditValue = r Then FirstTag = rt
             If RemarksEdit().EditValue = r Then RateIndex = rt
             If SupplierContactEdit().EditValue = r Then HeaderCount = rt
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub LoadPrimaryDetails(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetProductSearch(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(ProductSearch, String.Empty, False, False) Then
                 ' This differs from the supplier and warehouse queries in its first fragment and
                 ' one later fragment. The rest of the text is shared.
                 Query = CallerVerifier.GetString2(-1143374260) &
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) &
                     CallerVerifier.GetString2(-1144489489) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) &
-                    CallerVerifier.GetString2(-1144489517) & GetProductSearch().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                    CallerVerifier.GetString2(-1144489517) & ProductSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 Dim kok As Data.SqlClient.SqlDataReader
                 kok = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
                 If kok.HasRows Then
@@ -208,27 +208,27 @@ Partial Public NotInheritable Class EntryEditorForm3
                     Try
                         ' Under late binding, assigning a DBNull column to Text throws. The first
                         ' such column stops the remaining assignments and shows the alert.
-                        GetQuantityTextBox().Text = kok(CallerVerifier.GetString2(-1144489263))
-                        GetPriceTextBox().Text = kok(CallerVerifier.GetString2(-1144489298))
-                        GetTaxTextBox().Text = kok(CallerVerifier.GetString2(-1143373849))
+                        QuantityTextBox.Text = kok(CallerVerifier.GetString2(-1144489263))
+                        PriceTextBox.Text = kok(CallerVerifier.GetString2(-1144489298))
+                        TaxTextBox.Text = kok(CallerVerifier.GetString2(-1143373849))
                         ' Two columns are joined with a fixed separator fragment.
-                        GetTotalTextBox().Text = kok(CallerVerifier.GetString2(-1144489292)) & CallerVerifier.GetString2(-1144066343) & kok(CallerVerifier.GetString2(-1144489285))
-                        GetDiscountTextBox().Text = kok(CallerVerifier.GetString2(-1144489344))
+                        TotalTextBox.Text = kok(CallerVerifier.GetString2(-1144489292)) & CallerVerifier.GetString2(-1144066343) & kok(CallerVerifier.GetString2(-1144489285))
+                        DiscountTextBox.Text = kok(CallerVerifier.GetString2(-1144489344))
                         ' Tag is read back with CInt in LoadSelectedRecord, so it must hold a
                         ' value that converts to Integer.
-                        GetQuantityTextBox().Tag = kok(CallerVerifier.GetString2(-1144354951))
+                        QuantityTextBox.Tag = kok(CallerVerifier.GetString2(-1144354951))
                     Catch
                         GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144293771)), 10000)
                     End Try
                 Else
-                    GetQuantityTextBox().Text = String.Empty
-                    GetPriceTextBox().Text = String.Empty
-                    GetTaxTextBox().Text = String.Empty
-                    GetTotalTextBox().Text = String.Empty
-                    GetDiscountTextBox().Text = String.Empty
+                    QuantityTextBox.Text = String.Empty
+                    PriceTextBox.Text = String.Empty
+                    TaxTextBox.Text = String.Empty
+                    TotalTextBox.Text = String.Empty
+                    DiscountTextBox.Text = String.Empty
                     ' On no row, the Tag gets the same fixed fragment as when the lookup is
                     ' invalid.
-                    GetQuantityTextBox().Tag = CallerVerifier.GetString2(-1144099316)
+                    QuantityTextBox.Tag = CallerVerifier.GetString2(-1144099316)
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
@@ -236,12 +236,12 @@ Partial Public NotInheritable Class EntryEditorForm3
                 kok = Nothing
             Else
                 ' An invalid lookup clears the fields without showing a message.
-                GetQuantityTextBox().Text = String.Empty
-                GetPriceTextBox().Text = String.Empty
-                GetTaxTextBox().Text = String.Empty
-                GetTotalTextBox().Text = String.Empty
-                GetDiscountTextBox().Text = String.Empty
-                GetQuantityTextBox().Tag = CallerVerifier.GetString2(-1144099316)
+                QuantityTextBox.Text = String.Empty
+                PriceTextBox.Text = String.Empty
+                TaxTextBox.Text = String.Empty
+                TotalTextBox.Text = String.Empty
+                DiscountTextBox.Text = String.Empty
+                QuantityTextBox.Tag = CallerVerifier.GetString2(-1144099316)
             End If
 
         Catch ex As Exception
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub LoadSecondaryDetails(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetSupplierSearch(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(SupplierSearch, String.Empty, False, False) Then
                 Query = CallerVerifier.GetString2(-1144044582) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294771), CallerVerifier.GetString2(-1144100244)) &
                     CallerVerifier.GetString2(-1144294767) &
@@ -286,7 +286,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) &
                     CallerVerifier.GetString2(-1144489489) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) &
-                    CallerVerifier.GetString2(-1144489517) & GetSupplierSearch().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                    CallerVerifier.GetString2(-1144489517) & SupplierSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 Dim kok As Data.SqlClient.SqlDataReader
                 kok = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
                 If kok.HasRows Then
@@ -343,7 +343,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' </summary>
     Private Sub LoadTertiaryDetails(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetWarehouseSearch(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(WarehouseSearch, String.Empty, False, False) Then
                 Query = CallerVerifier.GetString2(-1144044582) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294771), CallerVerifier.GetString2(-1144100244)) &
                     CallerVerifier.GetString2(-1144294767) &
@@ -366,7 +366,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) &
                     CallerVerifier.GetString2(-1144489489) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) &
-                    CallerVerifier.GetString2(-1144489517) & GetWarehouseSearch().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                    CallerVerifier.GetString2(-1144489517) & WarehouseSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 Dim kok As Data.SqlClient.SqlDataReader
                 kok = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
                 If kok.HasRows Then
@@ -421,7 +421,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     Private Sub ConfirmClosing(ByVal sender As Object, ByVal e As CancelEventArgs)
         Try
             ' Or is not short-circuiting, so all three comparisons are always evaluated.
-            If Not (GetGroupSelector().Text = CallerVerifier.GetString2(-1144101506) Or GetGroupSelector().Text = CallerVerifier.GetString2(-1144118448) Or GetGroupSelector().Text = CallerVerifier.GetString2(-1144116718)) Then
+            If Not (GroupSelector.Text = CallerVerifier.GetString2(-1144101506) Or GroupSelector.Text = CallerVerifier.GetString2(-1144118448) Or GroupSelector.Text = CallerVerifier.GetString2(-1144116718)) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143373915)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 e.Cancel = True
             End If
@@ -441,7 +441,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' Columns(0) throws with no handler here.
     ''' </summary>
     Private Sub HidePrimaryLookupColumn(sender As Object, e As EventArgs)
-        CType(RegionLookup().Properties.View, ColumnView).Columns(0).Visible = False
+        CType(RegionSearchLookup().Properties.View, ColumnView).Columns(0).Visible = False
     End Sub
 
     Private Sub HideSecondaryLookupColumn(sender As Object, e As EventArgs)
@@ -449,7 +449,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub HideTertiaryLookupColumn(sender As Object, e As EventArgs)
-        CType(GetCustomerLookUp().Properties.View, ColumnView).Columns(0).Visible = False
+        CType(CustomerLookUp.Properties.View, ColumnView).Columns(0).Visible = False
     End Sub
 
     Private Sub HideQuaternaryLookupColumn(sender As Object, e As EventArgs)
@@ -503,10 +503,10 @@ Partial Public NotInheritable Class EntryEditorForm3
     Private Sub ColorByZeroValue(sender As Object, e As EventArgs)
         ' Under late binding, a Nothing EditValue also compares equal to zero, so an empty editor
         ' turns red. A DBNull value makes the comparison throw, with no handler here.
-        If GetNoteTextEdit().EditValue = 0 Then
-            GetNoteTextEdit().ForeColor = Color.Red
+        If NoteTextEdit.EditValue = 0 Then
+            NoteTextEdit.ForeColor = Color.Red
         Else
-            GetNoteTextEdit().ForeColor = Color.Black
+            NoteTextEdit.ForeColor = Color.Black
         End If
     End Sub
 End Class

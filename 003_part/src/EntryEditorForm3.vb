@@ -9,30 +9,30 @@ Partial Public NotInheritable Class EntryEditorForm3
 	Private _components As System.ComponentModel.IContainer
 	Friend WithEvents _valueLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerLabel As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _headerCodeTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerNoteTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerAmountTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerOwnerTextEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit29 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit30 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit31 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit32 As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _headerNameLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerDateLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerStatusLabel As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _headerStatusTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerRefTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerUnitTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerCurrencyTextEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit33 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit34 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TotalTextBox As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents GroupTwoFirstEdit As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _headerRateLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerTotalLabel As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _headerDiscountTextEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents LineNameEdit3 As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _headerTaxLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerShippingLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerQuantityLabel As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _headerWeightTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerVolumeTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerDueTextEdit As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _headerRegionTextEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents LineTotalEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents LineValueEdit3 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents NTerritorry As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents NetAmountEdit As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _headerRegionLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerPeriodLabel As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _headerPeriodTextEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents PaymentTypeEdit As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _headerBlankLabel As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _headerSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
 	Friend WithEvents _headerGridView As DevExpress.XtraGrid.Views.Grid.GridView
@@ -40,17 +40,17 @@ Partial Public NotInheritable Class EntryEditorForm3
 	Friend WithEvents _extraLabelTwo As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _notesMemoEdit As DevExpress.XtraEditors.MemoEdit
 	Friend WithEvents _extraLabelThree As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _extraTextEditOne As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextBox26 As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _extraLabelFour As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _extraSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
 	Friend WithEvents _extraGridView As DevExpress.XtraGrid.Views.Grid.GridView
 	Friend WithEvents _extraLabelFive As DevExpress.XtraEditors.LabelControl
-	Friend WithEvents _extraTextEditTwo As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents ThirdAmountEdit As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _extraLabelSix As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _extraSearchLookUpTwo As DevExpress.XtraEditors.SearchLookUpEdit
 	Friend WithEvents _extraGridViewTwo As DevExpress.XtraGrid.Views.Grid.GridView
-	Friend WithEvents _extraTextEditThree As DevExpress.XtraEditors.TextEdit
-	Friend WithEvents _extraTextEditFour As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents ThirdProjectCodeEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents ThirdProjectEdit As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _extraTextEditFive As DevExpress.XtraEditors.TextEdit
 	Friend WithEvents _extraLabelSeven As DevExpress.XtraEditors.LabelControl
 	Friend WithEvents _extraTextEditSix As DevExpress.XtraEditors.TextEdit
