@@ -210,7 +210,7 @@ Public Class EntryEditForm
                     Me.Close()
                 End If
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then
-                    ServiceRegistry.GetSlot90().nmr(SuppId)
+                    ServiceRegistry.GetSlot90().SetMode(SuppId)
                 End If
             End If
         Catch ex As Exception

@@ -207,7 +207,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             AppendLineSql(UnitLookUp, OwnerLookUp, InputTextBox08, SQLList)
             AppendLineSql(LookUpEdit06, LookUpEdit05, InputTextBox07, SQLList)
             AppendLineSql(LookUpEdit04, LookUpEdit03, InputTextBox06, SQLList)
-            AppendLineSql(LookUpEdit02, FourthLineLookUp, InputTextBox05, SQLList)
+            AppendLineSql(LookUpEdit02, LookUpEdit01, InputTextBox05, SQLList)
             DataAccess2.RunScriptsWithProgressAndSql(Me, SQLList, 30, Nothing, 4, False, Nothing, String.Empty, Nothing, True, CallerVerifier.GetString2(-1143389497))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143389542) + ex.Message.ToString, 10000)
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             sql += CallerVerifier.GetString2(-1143388443) & AppHelper.BuildTextLiteral(TextEdit03, True, False)
             sql += CallerVerifier.GetString2(-1143388469) & AppHelper.GetLookUpQuoted(LookUpEdit02, True)
-            sql += CallerVerifier.GetString2(-1143388451) & AppHelper.GetLookUpQuoted(FourthLineLookUp, True)
+            sql += CallerVerifier.GetString2(-1143388451) & AppHelper.GetLookUpQuoted(LookUpEdit01, True)
             sql += CallerVerifier.GetString2(-1143388500) & AppHelper.GetValidatedText(TextEdit02, True)
             sql += CallerVerifier.GetString2(-1143388496) & AppHelper.GetValidatedText(ReferenceCodeTextBox, True)
             sql += CallerVerifier.GetString2(-1143388518) & AppHelper.GetValidatedText(ExtraTextBox, True)

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class EntryEditorForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents FourthLineLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lineUnitLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents DescriptionEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ChannelLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ExtraValueEdit As DevExpress.XtraEditors.TextEdit

@@ -69,7 +69,6 @@ Partial NotInheritable Class EntryEditorForm3
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.FourthLineLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.DescriptionEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ChannelLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ExtraValueEdit = New DevExpress.XtraEditors.TextEdit()
@@ -239,7 +238,7 @@ Partial NotInheritable Class EntryEditorForm3
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.AutoScroll = True
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.FourthLineLookUp, Me.DescriptionEdit, Me.ChannelLookUp, Me.ExtraValueEdit, Me.FirstGroupOptionEdit, Me.FirstPanelTextEdit,
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.DescriptionEdit, Me.ChannelLookUp, Me.ExtraValueEdit, Me.FirstGroupOptionEdit, Me.FirstPanelTextEdit,
             Me.DefaultLookUp, Me.CourierInfoEdit, Me.GroupSelector, Me.DiscountTextBox, Me.ExtraEdit, Me.ExtraTextBox,
             Me.LookUpEdit01, Me.FirstLineEdit, Me.LookUpEdit02, Me.InputTextBox01, Me.GroupControl01, Me.InputTextBox02,
             Me.InputTextBox03, Me.InputTextBox04, Me.InputTextBox05, Me.InputTextBox06, Me.InputTextBox07, Me.InputTextBox08,

@@ -189,7 +189,7 @@ Public NotInheritable Class ItemEditForm2
                     ServiceRegistry.GetSlot91().aqtr(Nothing, Nothing)
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().nmr(recordId)
+                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)
 
             End If
 

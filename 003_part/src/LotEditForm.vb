@@ -209,7 +209,7 @@ Public NotInheritable Class LotEditForm
                     ServiceRegistry.GetSlot91().NewButton_ItemClick(Nothing, Nothing)
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().RefreshGridData(recordId)
+                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
