@@ -44,19 +44,19 @@ Partial Public NotInheritable Class MainForm
                         Exit For
                     End If
 
-                    Dim LastResult As Boolean = Await DataImporter.RunFormWithOptionsAsync(Me, HasMultipleFiles, _fileNames(Index), OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, StatusTextBox, 2, FourthMemo, False, False, 0)
+                    Dim LastResult As Boolean = Await DataImporter.RunFormWithOptionsAsync(Me, HasMultipleFiles, _fileNames(Index), OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, SecondTextBox, 2, FourthMemo, False, False, 0)
                     If OptionCheckThree.Checked Then
                         If Not (LastResult) Then
                             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142727209), MainGridView, Nothing, String.Empty, False)
                             Exit For
                         End If
                     End If
-                    GridHelper.AddTimestampedLogRow(StatusTextBox.Text, MainGridView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(SecondTextBox.Text, MainGridView, Nothing, String.Empty, False)
                     Application.DoEvents()
                 Next
 
                 If Not ServiceRegistry.GetSlot12 Is Nothing Then
-                    ServiceRegistry.GetSlot12.agjj(Nothing, Nothing)
+                    ServiceRegistry.GetSlot12.RestoreFilterState(Nothing, Nothing)
                 End If
                 Refresh()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143715854)), 5000)
@@ -79,23 +79,23 @@ Partial Public NotInheritable Class MainForm
         Try
             If SecondLookUp.EditValue = 3 Then
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_One_Call_Send, CallerVerifier.GetString2(-1144063909), StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_One_Call_Send, CallerVerifier.GetString2(-1144063909), SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Username_MePartner, CallerVerifier.GetString2(-1144067068), StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Username_MePartner, CallerVerifier.GetString2(-1144067068), SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Password_MePartner, CallerVerifier.GetString2(-1144066577), StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Password_MePartner, CallerVerifier.GetString2(-1144066577), SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Token, CallerVerifier.GetString2(-1142090466), StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_Token, CallerVerifier.GetString2(-1142090466), SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_customers_id, CallerVerifier.GetString2(-1144066574), StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_customers_id, CallerVerifier.GetString2(-1144066574), SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
-                StatusTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_recipient_email, CallerVerifier.GetString2(-1142090337), StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.ValidateFieldValue(InvoiceModels.Settings.ESKAP_recipient_email, CallerVerifier.GetString2(-1142090337), SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
                 Dim _myOptions As RestClientOptions = New RestClientOptions()
                 Dim _myClient As RestClient = New RestClient(_myOptions)
@@ -109,13 +109,13 @@ Partial Public NotInheritable Class MainForm
                 Request.AddParameter(CallerVerifier.GetString2(-1144063492), InvoiceModels.Settings.ESKAP_Username_MePartner, True)
                 Request.AddParameter(CallerVerifier.GetString2(-1144063543), InvoiceModels.Settings.ESKAP_Password_MePartner, True)
 
-                StatusTextBox.Text = DataImporter.CheckFileExists(FourthTextBox.Text, StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.CheckFileExists(FourthTextBox.Text, SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
                 Request.AddFile(CallerVerifier.GetString2(-1142087134), FourthTextBox.Text, RestSharp.ContentType.Xml, Nothing)
 
-                StatusTextBox.Text = DataImporter.CheckFileExists(ThirdTextBox.Text, StatusTextBox, False, True)
-                If StatusTextBox.Text.Length > 0 Then : Exit Sub : End If
+                SecondTextBox.Text = DataImporter.CheckFileExists(ThirdTextBox.Text, SecondTextBox, False, True)
+                If SecondTextBox.Text.Length > 0 Then : Exit Sub : End If
 
                 Request.AddFile(CallerVerifier.GetString2(-1142087119), ThirdTextBox.Text, RestSharp.ContentType.Xml, Nothing)
                 Request.AddParameter(CallerVerifier.GetString2(-1144063526), InvoiceModels.Settings.ESKAP_customers_id, True)
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class MainForm
                     Dim _myResponse = Await _myClient.ExecuteAsync(Request)
                     ResponseText = Regex.Unescape(_myResponse.Content)
                 Catch SendError As Exception
-                    StatusTextBox.Text = CallerVerifier.GetString2(-1142087168) + SendError.Message.ToString
+                    SecondTextBox.Text = CallerVerifier.GetString2(-1142087168) + SendError.Message.ToString
 
                     Exit Sub
                 End Try
@@ -149,22 +149,22 @@ Partial Public NotInheritable Class MainForm
 
                             Dim RecordUid As String = CallerVerifier.GetString2(-1142742988) + ApiResult.Data(0).uid
 
-                            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144062882) + AppHelper.EscapeQuotes(ApiResult.Data(0).mark) + CallerVerifier.GetString2(-1144099657) + AppHelper.EscapeQuotes(ApiResult.Data(0).uid) + CallerVerifier.GetString2(-1144064317) + AppHelper.EscapeQuotes(RecordUid) + CallerVerifier.GetString2(-1144064303) + AppHelper.EscapeQuotes(SixthTextBox.Text) + CallerVerifier.GetString2(-1144062958) + AppHelper.EscapeQuotes(ApiResult.Data(0).authentication_code) + CallerVerifier.GetString2(-1144062467) + AppHelper.EscapeQuotes(ExtraInfoTextBox.Text) + CallerVerifier.GetString2(-1144064406) + _fileNames(0)
+                            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144062882) + AppHelper.EscapeQuotes(ApiResult.Data(0).mark) + CallerVerifier.GetString2(-1144099657) + AppHelper.EscapeQuotes(ApiResult.Data(0).uid) + CallerVerifier.GetString2(-1144064317) + AppHelper.EscapeQuotes(RecordUid) + CallerVerifier.GetString2(-1144064303) + AppHelper.EscapeQuotes(SixthTextBox.Text) + CallerVerifier.GetString2(-1144062958) + AppHelper.EscapeQuotes(ApiResult.Data(0).authentication_code) + CallerVerifier.GetString2(-1144062467) + AppHelper.EscapeQuotes(FifthTextBox.Text) + CallerVerifier.GetString2(-1144064406) + _fileNames(0)
 
                             Dim ErrorCode As Integer = 0
 
                             DataAccess2.ExecuteNonQueryWithProgress(DataAccess.BaseUrl, String.Empty, ErrorCode, 30)
 
                             If (ErrorCode > 0) Then
-                                StatusTextBox.Text = _fileNames(0) + CallerVerifier.GetString2(-1142742536) + ApiResult.Data(0).mark + CallerVerifier.GetString2(-1144120042) + ApiResult.Data(0).uid
+                                SecondTextBox.Text = _fileNames(0) + CallerVerifier.GetString2(-1142742536) + ApiResult.Data(0).mark + CallerVerifier.GetString2(-1144120042) + ApiResult.Data(0).uid
                             Else
-                                StatusTextBox.Text = _fileNames(0) + CallerVerifier.GetString2(-1142742629) + ApiResult.Data(0).mark + CallerVerifier.GetString2(-1144120042) + ApiResult.Data(0).uid
+                                SecondTextBox.Text = _fileNames(0) + CallerVerifier.GetString2(-1142742629) + ApiResult.Data(0).mark + CallerVerifier.GetString2(-1144120042) + ApiResult.Data(0).uid
                             End If
 
                         End If
                     Else
 
-                        StatusTextBox.Text = _fileNames(0) + CallerVerifier.GetString2(-1142742726)
+                        SecondTextBox.Text = _fileNames(0) + CallerVerifier.GetString2(-1142742726)
 
                     End If
 

@@ -73,10 +73,10 @@ Partial Public NotInheritable Class MainForm
                         GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1143518128), 5000)
                         Exit For
                     End If
-                    If rbatchV1.Checked Then
-                        paid = Await DataImporter.RunFormAsync(Me, isMulti, CInt(_fileNames(x)), 0, OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, cbxTax, 2, FourthMemo)
+                    If OptionCheckFour.Checked Then
+                        paid = Await DataImporter.RunFormAsync(Me, isMulti, CInt(_fileNames(x)), 0, OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, SecondTextBox, 2, FourthMemo)
                     Else
-                        paid = Await DataImporter.RunFormWithOptionsAsync(Me, isMulti, CInt(_fileNames(x)), OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, cbxTax, 2, FourthMemo, OptionCheckSix.Checked, False, CInt(GetGroupLookup().EditValue))
+                        paid = Await DataImporter.RunFormWithOptionsAsync(Me, isMulti, CInt(_fileNames(x)), OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, SecondTextBox, 2, FourthMemo, OptionCheckSix.Checked, False, CInt(GetGroupLookup().EditValue))
                     End If
 
                     ' With this option the first failed payment ends the batch. Otherwise failures
@@ -87,13 +87,13 @@ Partial Public NotInheritable Class MainForm
                             Exit For
                         End If
                     End If
-                    GridHelper.AddTimestampedLogRow(cbxTax.Text, MainGridView, Nothing, String.Empty, False)
+                    GridHelper.AddTimestampedLogRow(SecondTextBox.Text, MainGridView, Nothing, String.Empty, False)
                     MainGridView.SetRowCellValue(0, "DiskonPersen", paid)
                     Application.DoEvents()
                 Next x
 
                 ' The related view is refreshed only if it is open.
-                If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RefreshItem_ItemClick(Nothing, Nothing)
+                If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
 
                 GetOpenButton().Visible = IIf(_fileNames.Length = 1, True, False)
                 Refresh()

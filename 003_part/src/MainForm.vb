@@ -89,6 +89,18 @@ Partial Public NotInheritable Class MainForm
     Private _itemCount As Integer
     Private _amount As Decimal
     Private _suffixText As String
+    Private _components As System.ComponentModel.IContainer
+    Private _autoRun As Boolean
+
+    ''' <summary>
+    ''' selectedIds is the comma-separated list of record ids the callers pass. With autoRun the
+    ''' form closes by itself once a single record has been paid.
+    ''' </summary>
+    Public Sub New(ByVal selectedIds As String, ByVal autoRun As Boolean)
+        InitializeComponent()
+        _selectedIds = selectedIds
+        _autoRun = autoRun
+    End Sub
 
     Private Sub HandleClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ServiceRegistry.SetSlot112(Nothing)

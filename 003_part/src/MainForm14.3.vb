@@ -164,10 +164,10 @@ Partial Public NotInheritable Class MainForm14
 
             Dim commandyazlist As New List(Of String)
             ' The save statement goes first so it runs before the note that is added below.
-            commandyazlist.Add(DataAccess2.BuildSaveSql(Me, psbno, _reportCode, _currentState, _controlList, _reportType, Nothing, Nothing, String.Empty, False, String.Empty))
+            commandyazlist.Add(DataAccess2.BuildUpdateSql(Me, _resourceText, _reportCode, _currentState, _controlList, _reportType, Nothing, Nothing, String.Empty, False, String.Empty))
 
             ' The note is only built when the count is positive and the description is not empty.
-            If CountSpin.EditValue > 0 And DescriptionEdit.Text.Length > 0 Then
+            If CountSpin.EditValue > 0 And CodeEdit.Text.Length > 0 Then
                 Dim aciklamastr As String = String.Empty
                 ' VB strings do not escape backslashes, so this text is written exactly as typed.
                 For sayac = 1 To CountSpin.EditValue
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class MainForm14
                 ' All three launchers check the same owned-form name. While that form exists, none
                 ' of them opens a new editor.
                 If Not FormLauncher.ActivateOwnedForm(Me, "FmNKTTank") Then
-                    Dim formadd As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, psbno, "NKTTank", "Çalışan Seçiniz-اختر موظف", _reportType, String.Empty)
+                    Dim formadd As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, _resourceText, "NKTTank", "Çalışan Seçiniz-اختر موظف", _reportType, String.Empty)
                     Me.AddOwnedForm(formadd)
                     formadd.Show()
                 End If
@@ -250,20 +250,20 @@ Partial Public NotInheritable Class MainForm14
 
     Private Sub ApplyLabelTexts(sender As Object, e As EventArgs)
         GetTextBox18.Text = CallerVerifier.GetString2(-1144076785)
-        NoteLabel.Text = CallerVerifier.GetString2(-1144325011)
+        InfoEdit2.Text = CallerVerifier.GetString2(-1144325011)
         GetTextBox38.Text = CallerVerifier.GetString2(-1144325039)
         GetTextBox40.Text = CallerVerifier.GetString2(-1144325104)
         GetTextBox32.Text = CallerVerifier.GetString2(-1144324651)
-        DetailLabel.Text = CallerVerifier.GetString2(-1144324714)
+        InfoEdit6.Text = CallerVerifier.GetString2(-1144324714)
     End Sub
 
     Private Sub ApplyAlternateLabelTexts(sender As Object, e As EventArgs)
         GetTextBox18.Text = CallerVerifier.GetString2(-1144324776)
-        NoteLabel.Text = CallerVerifier.GetString2(-1144324852)
+        InfoEdit2.Text = CallerVerifier.GetString2(-1144324852)
         GetTextBox38.Text = CallerVerifier.GetString2(-1144324367)
         GetTextBox40.Text = CallerVerifier.GetString2(-1144324431)
         GetTextBox32.Text = CallerVerifier.GetString2(-1144324482)
-        DetailLabel.Text = CallerVerifier.GetString2(-1144324552)
+        InfoEdit6.Text = CallerVerifier.GetString2(-1144324552)
     End Sub
 
     Private Sub ExportCurrentPage(sender As Object, e As EventArgs)
@@ -395,7 +395,7 @@ Partial Public NotInheritable Class MainForm14
                 ApplyButton.Enabled = False
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, "FmNKTTank") Then
-                    Dim formadd As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, psbno, "N_Yonetici", "Çalışan Seçiniz-اختر موظف", _reportType, String.Empty)
+                    Dim formadd As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, _resourceText, "N_Yonetici", "Çalışan Seçiniz-اختر موظف", _reportType, String.Empty)
                     Me.AddOwnedForm(formadd)
                     formadd.Show()
                 End If
@@ -420,7 +420,7 @@ Partial Public NotInheritable Class MainForm14
                 ApplyButton.Enabled = False
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, "FmNKTTank") Then
-                    Dim formadd As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, psbno, "N_Kalite_Takip_Egitimler", "Çalışan Seçiniz-اختر موظف", _reportType, String.Empty)
+                    Dim formadd As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, _resourceText, "N_Kalite_Takip_Egitimler", "Çalışan Seçiniz-اختر موظف", _reportType, String.Empty)
                     Me.AddOwnedForm(formadd)
                     formadd.Show()
                 End If

@@ -110,6 +110,15 @@ Partial Public NotInheritable Class MainForm16
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144002287) & ex.Message.ToString, 10000)
         End Try
     End Sub
+    ''' <summary>
+    ''' Shows the grid's rows again after an update or an import. The code that fetched the list is
+    ''' not in the source, so this binds the table the grid already holds once more (formats,
+    ''' summaries and hidden columns), and does nothing while the grid holds no table.
+    ''' </summary>
+    Private Sub HandleReloadAsync(sender As Object, e As EventArgs)
+        Dim table As DataTable = TryCast(DataGrid.DataSource, DataTable)
+        If table IsNot Nothing Then BindGridData(table)
+    End Sub
     Private Sub ConfigureGrid()
         Try
             Me.MainGridView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
@@ -149,13 +158,13 @@ Partial Public NotInheritable Class MainForm16
     End Sub
     Private Sub HandleBrowseFile(sender As Object, e As EventArgs)
         Try
-            Me.OpenFileDialog1.Title = TranslationModule.Translate(CallerVerifier.GetString2(-1144055108))
-            Me.OpenFileDialog1.InitialDirectory = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144055187), CallerVerifier.GetString2(-1144055172)))
-            Me.OpenFileDialog1.Filter = CallerVerifier.GetString2(-1144055222)
+            Me.FileBrowser.Title = TranslationModule.Translate(CallerVerifier.GetString2(-1144055108))
+            Me.FileBrowser.InitialDirectory = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144055187), CallerVerifier.GetString2(-1144055172)))
+            Me.FileBrowser.Filter = CallerVerifier.GetString2(-1144055222)
             ' FilterIndex is 1-based, so 2 selects the second filter pair.
-            Me.OpenFileDialog1.FilterIndex = 2
-            If (Me.OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
-                Me.PathTextBox.Text = Me.OpenFileDialog1.FileName
+            Me.FileBrowser.FilterIndex = 2
+            If (Me.FileBrowser.ShowDialog() = DialogResult.OK) Then
+                Me.PathTextBox.Text = Me.FileBrowser.FileName
                 Me.NotesMemo.Text = DataImporter.ReadFileWithCodePage(Me.PathTextBox.Text, CallerVerifier.GetString2(-1144055260))
                 ' The folder is remembered only after the file was read. A failed read skips this.
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144055187), Path.GetDirectoryName(Me.PathTextBox.Text))

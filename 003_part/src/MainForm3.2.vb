@@ -82,14 +82,14 @@ Partial Public NotInheritable Class MainForm3
                 Else
                     FormLauncher.IsEnabled = False
                 End If
-                RefreshFormState()
+                UpdateAdvancedVisibility()
             Else
                 LabelControl15.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144165971))
                 _flag2 = True
                 If _flag3 = True Then
                     LoadPageData()
                 End If
-                RefreshFormState()
+                UpdateAdvancedVisibility()
             End If
             ' Only DefaultTitle 2 swaps the link texts and the three images; other values keep the
             ' designer defaults.

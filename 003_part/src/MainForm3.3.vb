@@ -22,7 +22,7 @@ Partial Public NotInheritable Class MainForm3
     ''' so both field sets are read each time. Any failure is swallowed and leaves the controls
     ''' already set in place.
     ''' </summary>
-    Private Sub ApplyLocalizedValues()
+    Private Sub RecalculateTotals()
         Try
             TextEdit18.EditValue = IIf(RadioGroup1.EditValue = 1, _amount1, _alternateRate1)
             LabelControl24.Text = IIf(RadioGroup1.EditValue = 1, _primaryLabel10, _alternateLabel10)
@@ -151,10 +151,10 @@ Partial Public NotInheritable Class MainForm3
                         CheckEdit6.Checked = True
                         TextEdit23.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     ElseIf reader.Item(CallerVerifier.GetString2(-1144335877)) = 64 Then
-                        CheckEdit8.Checked = True
+                        SecondCheckBox.Checked = True
                         FirstTextBox.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     ElseIf reader.Item(CallerVerifier.GetString2(-1144335877)) = 128 Then
-                        CheckEdit9.Checked = True
+                        FirstCheckBox.Checked = True
                         TextEdit26.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     ElseIf reader.Item(CallerVerifier.GetString2(-1144335877)) = 256 Then
                         ThirdCheckBox.Checked = True
@@ -187,6 +187,24 @@ Partial Public NotInheritable Class MainForm3
 
         End If
 
+    End Sub
+#End Region
+
+#Region "Rendelés (stand-in)"
+    ''' <summary>
+    ''' Sends the order of the ticked modules to the vendor and returns its id. The vendor's order
+    ''' service is not in the source and is not rebuilt (billing): this stand-in places no order and
+    ''' returns 0, so ConfirmAndSave refuses the close and nothing is unlocked.
+    ''' </summary>
+    Private Function SubmitOrder() As Integer
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Would keep what the vendor returned for a placed order. SubmitOrder places none, so there is
+    ''' nothing to keep.
+    ''' </summary>
+    Private Sub SaveSettings()
     End Sub
 #End Region
 

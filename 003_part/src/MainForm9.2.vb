@@ -160,7 +160,7 @@ Partial Public NotInheritable Class MainForm9
 
             Dim tqs As New List(Of String)
 
-            tqs.Add(CStr(DataAccess2.BuildRecordSaveSql(Me, _titleText, _currentName, _selectedItem, _controlList, _currentIndex, Nothing, Nothing, String.Empty, False, String.Empty)))
+            tqs.Add(CStr(DataAccess2.BuildUpdateSql(Me, _titleText, _currentName, _selectedItem, _controlList, _currentIndex, Nothing, Nothing, String.Empty, False, String.Empty)))
 
 
             ' The list holds a single save statement. When the script runner returns anything
@@ -174,11 +174,11 @@ Partial Public NotInheritable Class MainForm9
                 FormLauncher.CustomerCode = TextBox33.Text
                 FormLauncher.CustomerName = TextBox31.Text
                 FormLauncher.ContactEmail = TextBox39.Text
-                FormLauncher.ContactPhone = ContactPhoneBox.Text
+                FormLauncher.ContactPhone = TextBox35.Text
                 FormLauncher.AddressLine = TextBox37.Text
                 FormLauncher.CityName = TextBox43.Text
                 FormLauncher.PostalCode = TextBox48.Text
-                FormLauncher.CountryCode = CountryCodeBox.Text
+                FormLauncher.CountryCode = TextBox44.Text
                 FormLauncher.CurrencyCode = textSearch.Text
                 FormLauncher.IsExported = CheckBox42.Checked
 
@@ -192,16 +192,16 @@ Partial Public NotInheritable Class MainForm9
 
                 FormLauncher.SerialNumber = InputBox11.Text
                 FormLauncher.Remarks = TextBox28.Text
-                ' ItemCodes slots 0 to 19 map to the fields in falling name order. textExtra20 to
-                ' textExtra17 fill 0 to 3, and TextBox85 to TextBox70 fill 4 to 19. Reordering
+                ' ItemCodes slots 0 to 19 map to the fields top to bottom, left column first. ValueBox0 to
+                ' ValueBox3 fill 0 to 3, SourceBox and TextBox84 to TextBox70 fill 4 to 19. Reordering
                 ' these lines moves values between slots.
-                FormLauncher.ItemCodes(0) = ValueBox2.Text
-                FormLauncher.ItemCodes(1) = ValueBox3.Text
-                FormLauncher.ItemCodes(2) = SourceBox.Text
-                FormLauncher.ItemCodes(3) = TextBox84.Text
+                FormLauncher.ItemCodes(0) = ValueBox0.Text
+                FormLauncher.ItemCodes(1) = ValueBox1.Text
+                FormLauncher.ItemCodes(2) = ValueBox2.Text
+                FormLauncher.ItemCodes(3) = ValueBox3.Text
 
 
-                FormLauncher.ItemCodes(4) = TextBox85.Text
+                FormLauncher.ItemCodes(4) = SourceBox.Text
                 FormLauncher.ItemCodes(5) = TextBox84.Text
                 FormLauncher.ItemCodes(6) = TextBox83.Text
                 FormLauncher.ItemCodes(7) = TextBox82.Text

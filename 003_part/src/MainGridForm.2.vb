@@ -27,12 +27,12 @@ Partial Public NotInheritable Class MainGridForm
     End Function
 
     ''' <summary>
-    ''' Closes the overlay stored in _overlayHandle and does nothing when that field is Nothing, so
+    ''' Closes the overlay stored in overlayHandle and does nothing when that field is Nothing, so
     ''' a Finally block can call it even if the overlay was never shown.
     ''' </summary>
     Private Sub CloseOverlaySplash(ByVal tmpOverlaySplashScreenHandle As IOverlaySplashScreenHandle)
-        If _overlayHandle IsNot Nothing Then
-            SplashScreenManager.CloseOverlayForm(_overlayHandle)
+        If overlayHandle IsNot Nothing Then
+            SplashScreenManager.CloseOverlayForm(overlayHandle)
         End If
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class MainGridForm
             ' The check states are set before the toggle handlers run, because each handler reads
             ' its check box rather than its arguments. That is why Nothing is passed to them.
             ShowGridCheck.Checked = True
-            AutoFilterRowCheck.Checked = True
+            ShowFooterCheck.Checked = True
             ToggleFindPanel(Nothing, Nothing)
             ToggleGroupPanel(Nothing, Nothing)
             ToggleAutoFilterRow(Nothing, Nothing)
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class MainGridForm
             GridHelper.LoadGridLayoutForForm(Me, MainGridView)
 
             RowBackColorName = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142446373), CallerVerifier.GetString2(-1144517974)))
-            SelectedRowColorName = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142446804), CallerVerifier.GetString2(-1144517974)))
+            RowBackColor2Name = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142446804), CallerVerifier.GetString2(-1144517974)))
 
             ' Alternating row colours are enabled only when the stored setting equals the default
             ' given to GetValue, which includes the case where the setting is absent.
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class MainGridForm
             ' The load time is shown in seconds to three decimals, e.g. 1.23456 s shows as
             ' "1.235".
             AppHost.AppHost.AppHost().LoadTimeItem.Caption = Math.Round(elapsedResult.TotalSeconds, 3).ToString
-            If Not _showPanel Then DetailPanel.Visible = False
+            If Not IsInitailCopy Then DetailPanel.Visible = False
             TranslationModule.TranslateForm(Me, MainBarManager, Nothing)
         End Try
     End Sub
@@ -120,12 +120,12 @@ Partial Public NotInheritable Class MainGridForm
             ' With N > 0 the placeholder becomes the total row count minus N, e.g. 1000 rows and N
             ' = 50 give 950. If N exceeds the count, the value is negative.
             If SearchEditItem.EditValue > 0 Then
-                _rowCount = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142669554))
-                _selectSql = _baseSql.Replace(CallerVerifier.GetString2(-1142669149), (_rowCount - SearchEditItem.EditValue).ToString)
+                autoid = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142669554))
+                tbl = adpt.Replace(CallerVerifier.GetString2(-1142669149), (autoid - SearchEditItem.EditValue).ToString)
             Else
-                _selectSql = _baseSql.Replace(CallerVerifier.GetString2(-1142669149), CallerVerifier.GetString2(-1144099316))
+                tbl = adpt.Replace(CallerVerifier.GetString2(-1142669149), CallerVerifier.GetString2(-1144099316))
             End If
-            DataAccess2.BindGridFromCode(MainGrid, _selectSql)
+            DataAccess2.BindGridFromCode(MainGrid, tbl)
             ' Each summary block has its own Try, so a missing summary field does not abort the
             ' load or skip the column setup below.
             Try
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class MainGridForm
             Try
                 ' The extra totals are added only when the base query text contains the first
                 ' field name.
-                If _baseSql.Contains(CallerVerifier.GetString2(-1144235299)) Then
+                If adpt.Contains(CallerVerifier.GetString2(-1144235299)) Then
                     GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144235299), String.Empty, 2)
                     GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144873911), String.Empty, 2)
                     GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144681235), String.Empty, 2)
@@ -146,16 +146,16 @@ Partial Public NotInheritable Class MainGridForm
             Catch
             End Try
 
-            GridHelper.ApplyColumnWidths(MainGrid, MainGridView, Me, _layoutName, False, False)
-            GridHelper.FixColumns(MainGrid, MainGridView, _fixedColumns)
+            GridHelper.ApplyColumnWidths(MainGrid, MainGridView, Me, filters, False, False)
+            GridHelper.FixColumns(MainGrid, MainGridView, crit)
 
             MainGrid.RepositoryItems.Add(_checkEditRepo)
 
             ' Columns(...) throws when the column is absent, and the outer Catch then reports it.
             MainGridView.Columns(CallerVerifier.GetString2(-1144259238)).ColumnEdit = _checkEditRepo
-            MainGrid.RepositoryItems.Add(_statusRepo)
+            MainGrid.RepositoryItems.Add(memoEditRepo)
 
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211503)).ColumnEdit = _statusRepo
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211503)).ColumnEdit = memoEditRepo
 
             MainGridView.Columns(CallerVerifier.GetString2(-1144102885)).AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
 
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class MainGridForm
 
     End Sub
     Private Sub ToggleAutoFilterRow(sender As Object, e As ItemClickEventArgs)
-        MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowCheck.Checked
+        MainGridView.OptionsView.ShowAutoFilterRow = ShowFooterCheck.Checked
     End Sub
     Private Sub PrintPreview(sender As Object, e As ItemClickEventArgs)
         MainGridView.ShowPrintPreview()
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 
     Private Sub ToggleGridLines(sender As Object, e As ItemClickEventArgs)
-        GridHelper.SetCustomizationVisible(MainGridView, SelectionModeCheck.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, FooterCheck.Checked)
     End Sub
 
     Private Sub ShowFilterEditor48(sender As Object, e As ItemClickEventArgs)
@@ -230,11 +230,11 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 
     Private Sub ToggleMultiSelectMode(sender As Object, e As ItemClickEventArgs)
-        If SelectionModeCheck.Checked Then
-            SelectionModeCheck.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
+        If FooterCheck.Checked Then
+            FooterCheck.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
-            SelectionModeCheck.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144307604))
+            FooterCheck.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144307604))
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
     End Sub
@@ -249,7 +249,7 @@ Partial Public NotInheritable Class MainGridForm
     ''' </summary>
     Public Sub RestoreFilterState(sender As Object, e As ItemClickEventArgs)
         Try
-            _overlayHandle = ShowOverlaySplash()
+            overlayHandle = ShowOverlaySplash()
             Try
                 Dim valuetoSearch As String = Me.MainGridView.FindFilterText
                 Dim filterCriteria As DevExpress.Data.Filtering.CriteriaOperator = Me.MainGridView.ActiveFilterCriteria
@@ -280,12 +280,12 @@ Partial Public NotInheritable Class MainGridForm
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460567) & ex.Message.ToString, 10000)
             End Try
         Finally
-            CloseOverlaySplash(_overlayHandle)
+            CloseOverlaySplash(overlayHandle)
         End Try
     End Sub
 
     Private Sub ToggleColumnAutoWidth(sender As Object, e As ItemClickEventArgs)
-        MainGridView.OptionsView.ColumnAutoWidth = ColumnAutoWidthCheck.Checked
+        MainGridView.OptionsView.ColumnAutoWidth = ExtraCheck.Checked
     End Sub
 
     Private Sub ShowRowDetails(sender As Object, e As EventArgs)
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class MainGridForm
             ' When no row is focused, GetDataRow gives Nothing and the exception is swallowed, so
             ' nothing opens.
             oRow = MainGridView.GetDataRow(MainGridView.FocusedRowHandle)
-            FormLauncher.OpenGridDetail(Me, CInt(oRow(CallerVerifier.GetString2(-1144101327))), MainGrid, String.Empty, Nothing, False, MainGridView, _showPanel, False, _jwtEnabled)
+            FormLauncher.OpenGridDetail(Me, CInt(oRow(CallerVerifier.GetString2(-1144101327))), MainGrid, String.Empty, Nothing, False, MainGridView, IsInitailCopy, False, _jwtEnabled)
 
         Catch
         End Try
@@ -303,11 +303,11 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 
     Private Sub ToggleFooter(sender As Object, e As ItemClickEventArgs)
-        MainGridView.OptionsView.ShowFooter = FooterCheck.Checked
+        MainGridView.OptionsView.ShowFooter = PreviewCheck.Checked
     End Sub
 
     Private Sub ShowFilterDialog(sender As Object, e As EventArgs)
-        FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, _showPanel, _allowEdit, _jwtEnabled)
+        FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, IsInitailCopy, IsInitailMove, _jwtEnabled)
 
     End Sub
 

@@ -75,7 +75,7 @@ Partial Public NotInheritable Class MainGridForm
             ' Enter and Delete call the same handlers as ProcessSelectedBarItem and
             ' DeleteSelectedBarItem, so keyboard and toolbar stay in step.
             If e.KeyCode = Keys.Enter Then ShowRowDetails(Nothing, Nothing)
-            If e.KeyCode = Keys.Delete Then RunAsyncRefresh(Nothing, Nothing)
+            If e.KeyCode = Keys.Delete Then DeleteCurrentItem(Nothing, Nothing)
         Catch : End Try
     End Sub
     Private Sub OpenEditForm(ByVal sender As Object, ByVal e As EventArgs)
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class MainGridForm
     Private Sub ProcessSelectedBarItem(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ShowRowDetails(Nothing, Nothing) : End Sub
     Private Sub DeleteSelectedBarItem(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        RunAsyncRefresh(Nothing, Nothing) : End Sub
+        DeleteCurrentItem(Nothing, Nothing) : End Sub
     Private Sub ShowRowInfoBarItem(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ShowRowInfo(Nothing, Nothing) : End Sub
     Private Sub OpenEditBarItem(ByVal sender As Object, ByVal e As ItemClickEventArgs)

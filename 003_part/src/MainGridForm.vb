@@ -36,6 +36,16 @@ Partial Public NotInheritable Class MainGridForm
     Dim overlayHandle As IOverlaySplashScreenHandle = Nothing
     Dim RowBackColorName As String
     Dim repeatStr2 As String
+    ''' <summary>
+    ''' The detail panel that the load hides when details are off. No piece places it on the form,
+    ''' so it is created here and stays unplaced.
+    ''' </summary>
+    Dim DetailPanel As New DevExpress.XtraEditors.PanelControl
+    ''' <summary>
+    ''' The lookup-code and type columns the print and row-colour handlers read. No piece creates
+    ''' them, so they stay Nothing and those handlers end in their own Catch.
+    ''' </summary>
+    Friend WithEvents gcMtd, gcType As DevExpress.XtraGrid.Columns.GridColumn
 
     ''' <summary>
     ''' Builds the list window. With only adapter and caption passed, every optional toolbar and

@@ -254,13 +254,13 @@ Public Class NumberEntryForm
                             targetEdit.[Text] = TextEdit6.[Text]
                         Case 1 'adunare
                             _Grid.SetRowCellValue(_Grid.FocusedRowHandle, _Grid.Columns("CNTVAL"), currentValue + amount)
-                            ServiceRegistry.GetSlot33().asov(_Grid.FocusedRowHandle, True)
+                            ServiceRegistry.GetSlot33().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 2   'scadere
                             _Grid.SetRowCellValue(_Grid.FocusedRowHandle, _Grid.Columns("CNTVAL"), currentValue - amount)
-                            ServiceRegistry.GetSlot33().asov(_Grid.FocusedRowHandle, True)
+                            ServiceRegistry.GetSlot33().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 3
                             _Grid.SetRowCellValue(_Grid.FocusedRowHandle, _Grid.Columns("CNTVAL"), amount)
-                            ServiceRegistry.GetSlot33().asov(_Grid.FocusedRowHandle, True)
+                            ServiceRegistry.GetSlot33().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 4
 
                             ' CheckEdit1 picks asow over asov for the focused line.

@@ -35,7 +35,7 @@ Partial Public NotInheritable Class OptionsForm2
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144234385), AppHelper.GetLookUpValueOrNull(LookUpEdit05, False), Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143112391), TextEdit01.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143126170), AppHelper.GetLookUpValueOrNull(ThemeChoice, False), Microsoft.Win32.RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125820), HostText.Text, Microsoft.Win32.RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125820), DatabaseText.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125792), PortText.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143126247), PasswordText.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143126136), ServerText.Text, Microsoft.Win32.RegistryValueKind.String)
@@ -44,9 +44,9 @@ Partial Public NotInheritable Class OptionsForm2
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143124051), UpdateCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144289295), LogCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144252680), TrayIconCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143124780), CheckEdit23.Checked, Microsoft.Win32.RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143124780), GeneralOptionCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125339), AutoStartCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125288), AppHelper.GetLookUpValueOrNull(LookUpEdit06, False), Microsoft.Win32.RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125288), AppHelper.GetLookUpValueOrNull(EncodingChoice, False), Microsoft.Win32.RegistryValueKind.String)
             ' Decimal spin values are stored as String values, so a retry count of 3 is written as
             ' "3".
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143126008), RetryCountSpin.Value, Microsoft.Win32.RegistryValueKind.String)
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class OptionsForm2
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             Dim ftps As New FluentFTP.FtpClient
-            ftps.Host = HostText.Text
+            ftps.Host = DatabaseText.Text
             If TimeoutText.Text.Length > 0 Then
                 ' The port comes from TimeoutText, and an empty field keeps the client's default
                 ' port. CInt throws on non-numeric text, and the Catch below turns that into a
@@ -206,7 +206,7 @@ Partial Public NotInheritable Class OptionsForm2
                     ' session.Open throws if it does not match.
                     .SshHostKeyFingerprint = ServerText.Text
                 End If
-                .HostName = HostText.Text
+                .HostName = DatabaseText.Text
                 .UserName = PortText.Text
                 .Password = PasswordText.Text
                 If TimeoutText.Text.Length > 0 Then

@@ -208,7 +208,7 @@ Partial Public NotInheritable Class OptionsForm4
             Catch
             End Try
             Try
-                GetCheckEdit5().Checked = Boolean.Parse(root.Element("p21").Value)
+                FirstCheckBox.Checked = Boolean.Parse(root.Element("p21").Value)
             Catch
             End Try
             Try
