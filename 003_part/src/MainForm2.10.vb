@@ -87,7 +87,7 @@ Partial Public NotInheritable Class MainForm2
             Dim btn As DevExpress.XtraEditors.SimpleButton = DirectCast(sender, DevExpress.XtraEditors.SimpleButton)
             ' Stores the clicked button's Tag in the tag1 cell of the focused row. No new row is
             ' added.
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("tag1"), btn.Tag)
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("tag1"), btn.Tag)
         Catch ex As Exception
         Finally
             If _viewMode = 7 Then SetResultsPageVisible(True)
@@ -229,11 +229,11 @@ Partial Public NotInheritable Class MainForm2
                 End If
             End If
 
-            ItemsView.CloseEditor()
-            ItemsView.UpdateCurrentRow()
-            ItemsView.AddNewRow()
-            ItemsView.FocusedColumn = ItemsView.Columns("CodArt")
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("CodArt"), CodArticol)
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
+            ItemsGridView.AddNewRow()
+            ItemsGridView.FocusedColumn = ItemsGridView.Columns("CodArt")
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("CodArt"), CodArticol)
 
             ' These defaults apply when the product is not found or the lookup fails. In that case
             ' the price-based choice below still runs.
@@ -277,21 +277,21 @@ Partial Public NotInheritable Class MainForm2
             End Try
 
             If vCant <> -1D Then
-                ItemsView.FocusedColumn = ItemsView.Columns("Cant")
+                ItemsGridView.FocusedColumn = ItemsGridView.Columns("Cant")
                 _duplicateChanged = False
-                ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Cant"), vCant)
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Cant"), vCant)
             End If
 
             If vPret <> -1D Then
-                ItemsView.FocusedColumn = ItemsView.Columns("Pret")
-                ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Pret"), vPret)
+                ItemsGridView.FocusedColumn = ItemsGridView.Columns("Pret")
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Pret"), vPret)
             End If
 
             ' Commits the row so the Pret value read below reflects any price just set.
-            ItemsView.CloseEditor()
-            ItemsView.UpdateCurrentRow()
-            ItemsView.ClearSelection()
-            ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
+            ItemsGridView.ClearSelection()
+            ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
             Me.ItemsGrid.Select()
 
             ' Both flags set: a zero price opens the amount form, any other price opens the remove
@@ -300,10 +300,10 @@ Partial Public NotInheritable Class MainForm2
             If askAmount And askRemove Then
                 ' A null or non-numeric Pret makes CDec throw. The outer Catch then shows an
                 ' alert, and the Finally still runs.
-                Dim currentPrice As Decimal = CDec(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Pret")))
+                Dim currentPrice As Decimal = CDec(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Pret")))
                 If currentPrice = 0D Then OpenAmountEditForm() Else OpenItemRemoveForm()
             ElseIf askAmount Then
-                Dim rowPrice As Decimal = CDec(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Pret")))
+                Dim rowPrice As Decimal = CDec(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Pret")))
                 If rowPrice = 0D Then OpenTaxForm()
             ElseIf askRemove Then
                 OpenItemRemoveForm()
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class MainForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144507498) & ex.Message.ToString, 10000)
         Finally
-            If ShowRowSummaryOnAdd Then ShowRowSummary(ItemsView.FocusedRowHandle)
+            If ShowRowSummaryOnAdd Then ShowRowSummary(ItemsGridView.FocusedRowHandle)
             IsEnabledJ = False
             Me.SearchEdit.Select()
 
@@ -341,31 +341,31 @@ Partial Public NotInheritable Class MainForm2
                 Return
             End If
 
-            ItemsView.CloseEditor()
-            ItemsView.UpdateCurrentRow()
-            ItemsView.AddNewRow()
-            ItemsView.FocusedColumn = ItemsView.Columns("CodArt")
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("CodArt"), CodArticol)
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
+            ItemsGridView.AddNewRow()
+            ItemsGridView.FocusedColumn = ItemsGridView.Columns("CodArt")
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("CodArt"), CodArticol)
 
-            ItemsView.FocusedColumn = ItemsView.Columns("Cant")
+            ItemsGridView.FocusedColumn = ItemsGridView.Columns("Cant")
             _duplicateChanged = False
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Cant"), vCant)
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Cant"), vCant)
 
-            ItemsView.FocusedColumn = ItemsView.Columns("Pret")
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Pret"), vPret)
+            ItemsGridView.FocusedColumn = ItemsGridView.Columns("Pret")
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Pret"), vPret)
 
-            ItemsView.FocusedColumn = ItemsView.Columns(CallerVerifier.GetString2(-1143018658))
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1143018658)), vExtra)
+            ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1143018658))
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143018658)), vExtra)
 
             If serie <> String.Empty Then
-                ItemsView.FocusedColumn = ItemsView.Columns(CallerVerifier.GetString2(-1144123118))
-                ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144123118)), serie)
+                ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118))
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), serie)
             End If
 
-            ItemsView.CloseEditor()
-            ItemsView.UpdateCurrentRow()
-            ItemsView.ClearSelection()
-            ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
+            ItemsGridView.ClearSelection()
+            ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
             Me.ItemsGrid.Select()
 
         Catch ex As Exception
@@ -387,12 +387,12 @@ Partial Public NotInheritable Class MainForm2
         Dim dr As SqlClient.SqlDataReader
         Dim drO As OleDb.OleDbDataReader
         Try
-            If ItemsView.RowCount = 0 Then
+            If ItemsGridView.RowCount = 0 Then
                 Return String.Empty
             End If
 
-            ItemsView.CloseEditor()
-            ItemsView.UpdateCurrentRow()
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
             Dim label As String = String.Empty
             Dim amount As Decimal
             amount = 0D
@@ -430,7 +430,7 @@ Partial Public NotInheritable Class MainForm2
             ' OptionC makes the text go into the other column, which is both read and written
             ' below.
             If OptionC Then columnName = CallerVerifier.GetString2(-1144123118)
-            itemText = AppHelper.ToStringOrEmpty(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(columnName)))
+            itemText = AppHelper.ToStringOrEmpty(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(columnName)))
             ' With extra text, the result is old text, separator, extra text, separator, label.
             ' Without it, the result is old text, separator, label.
             If extraText.Length > 0 Then
@@ -438,21 +438,21 @@ Partial Public NotInheritable Class MainForm2
             Else
                 itemText = itemText & CallerVerifier.GetString2(-1144118488) & label
             End If
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(columnName), itemText)
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(columnName), itemText)
 
             ' A non-zero amount is added to the current price. For example, Pret 10.00 with amount
             ' 2.50 becomes 12.50, and a negative amount lowers the price.
             If amount <> 0D Then
-                Dim newPrice As Decimal = CDec(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Pret")))
+                Dim newPrice As Decimal = CDec(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Pret")))
                 newPrice = newPrice + amount
-                ItemsView.FocusedColumn = ItemsView.Columns("Pret")
-                ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("Pret"), newPrice)
+                ItemsGridView.FocusedColumn = ItemsGridView.Columns("Pret")
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("Pret"), newPrice)
             End If
 
-            ItemsView.CloseEditor()
-            ItemsView.UpdateCurrentRow()
-            ItemsView.ClearSelection()
-            ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
+            ItemsGridView.ClearSelection()
+            ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
             Me.ItemsGrid.Select()
             Return itemText
         Catch ex As Exception

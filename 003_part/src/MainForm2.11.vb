@@ -32,11 +32,11 @@ Partial Public NotInheritable Class MainForm2
             ' Nothing happens for a line without an item id, for a group row, or for a line whose
             ' marker column holds any value. Only lines where that column is DBNull take part,
             ' here and in the loop below.
-            If AppHelper.IsNullOrEmptyValue(GV.GetRowCellValue(rowHandles, GV.Columns(CallerVerifier.GetString2(-1144315611)))) _
-            Or GV.IsGroupRow(rowHandles) _
-            Or Not GV.GetRowCellValue(rowHandles, GV.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value _
+            If AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(rowHandles, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) _
+            Or ItemsGridView.IsGroupRow(rowHandles) _
+            Or Not ItemsGridView.GetRowCellValue(rowHandles, ItemsGridView.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value _
             Then Return
-            Dim tmpId As Integer = GV.GetRowCellValue(rowHandles, GV.Columns(CallerVerifier.GetString2(-1144315611)))
+            Dim tmpId As Integer = ItemsGridView.GetRowCellValue(rowHandles, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))
             Dim dtm As DataRow
             ' When logged in, the threshold and price come from the in-memory product table, found
             ' by primary key. Otherwise they are read with a query on the item id.
@@ -89,13 +89,13 @@ Partial Public NotInheritable Class MainForm2
                 ' Sums the quantity of every eligible line with the same item id, rounded to 8
                 ' decimals. temp collects those row handles in ascending order, so its last entry
                 ' is always lastRow.
-                For lrow As Integer = 0 To GV.DataRowCount - 1
-                    If GV.GetRowCellValue(lrow, GV.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then
-                        If Not AppHelper.IsNullOrEmptyValue(GV.GetRowCellValue(lrow, GV.Columns(CallerVerifier.GetString2(-1144315611)))) _
-                        And Not GV.IsGroupRow(lrow) _
+                For lrow As Integer = 0 To ItemsGridView.DataRowCount - 1
+                    If ItemsGridView.GetRowCellValue(lrow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then
+                        If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(lrow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) _
+                        And Not ItemsGridView.IsGroupRow(lrow) _
                         Then
-                            If tmpId = GV.GetRowCellValue(lrow, GV.Columns(CallerVerifier.GetString2(-1144315611))) Then
-                                totalQ += AppHelper.ParseRoundedDecimal(GV.GetRowCellValue(lrow, GV.Columns(CallerVerifier.GetString2(-1144126548))), 8)
+                            If tmpId = ItemsGridView.GetRowCellValue(lrow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))) Then
+                                totalQ += AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(lrow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))), 8)
                                 lastRow = lrow
                                 lastIndex += 1
                                 temp.Add(lrow)
@@ -112,33 +112,33 @@ Partial Public NotInheritable Class MainForm2
                     ' price.
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143018113), False) = 1 Then
                         ' In the example above, the last line's quantity becomes 12.
-                        GV.SetRowCellValue(lastRow, GV.Columns(CallerVerifier.GetString2(-1144126548)), totalQ)
+                        ItemsGridView.SetRowCellValue(lastRow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), totalQ)
                         ' This setting chooses where the price goes. At 0 it is written into the
                         ' first price column. Otherwise that column is zeroed and the price goes
                         ' into the second column. Each branch uses its own translated note text.
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144889967), False) = 0 Then
-                            GV.SetRowCellValue(lastRow, GV.Columns(CallerVerifier.GetString2(-1144123361)), stock)
-                            GV.SetRowCellValue(lastRow, GV.Columns(CallerVerifier.GetString2(-1144123118)),
+                            ItemsGridView.SetRowCellValue(lastRow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), stock)
+                            ItemsGridView.SetRowCellValue(lastRow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)),
                                 String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143018174)), Math.Round(qty, 2).ToString, Math.Round(stock, 2).ToString))
                         Else
-                            GV.SetRowCellValue(lastRow, GV.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
-                            GV.SetRowCellValue(lastRow, GV.Columns(CallerVerifier.GetString2(-1144212110)), stock)
-                            GV.SetRowCellValue(lastRow, GV.Columns(CallerVerifier.GetString2(-1144123118)),
+                            ItemsGridView.SetRowCellValue(lastRow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
+                            ItemsGridView.SetRowCellValue(lastRow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), stock)
+                            ItemsGridView.SetRowCellValue(lastRow, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)),
                                 String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143018213)), Math.Round(qty, 2).ToString, Math.Round(stock, 2).ToString))
                         End If
                         ' The selection is cleared first, so only the lines folded into lastRow
                         ' end up selected.
-                        GV.ClearSelection()
+                        ItemsGridView.ClearSelection()
 
                         ' Stops at Count - 2 so that lastRow, which now carries the total, is
                         ' never selected. With a single matching line, nothing is selected.
                         For i As Integer = 0 To temp.Count - 2
-                            GV.SelectRow(temp(i))
+                            ItemsGridView.SelectRow(temp(i))
                         Next
 
                         ' The alert appears only when TrackSelectedKeys returns True for the
                         ' selected lines.
-                        If TrackSelectedKeys(GV, _selectedKeys, selectionKey) = True Then
+                        If TrackSelectedKeys(ItemsGridView, _selectedKeys, selectionKey) = True Then
                             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144889967), False) = 0 Then
                                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143017772)), Math.Round(qty, 2).ToString, Math.Round(stock, 2).ToString), 5000)
                             Else
@@ -150,13 +150,13 @@ Partial Public NotInheritable Class MainForm2
                         ' quantity is left unchanged.
                         For i As Integer = 0 To temp.Count - 1
                             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144889967), False) = 0 Then
-                                GV.SetRowCellValue(temp(i), GV.Columns(CallerVerifier.GetString2(-1144123361)), stock)
-                                GV.SetRowCellValue(temp(i), GV.Columns(CallerVerifier.GetString2(-1144123118)),
+                                ItemsGridView.SetRowCellValue(temp(i), ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), stock)
+                                ItemsGridView.SetRowCellValue(temp(i), ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)),
                                     String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143018174)), Math.Round(qty, 2).ToString, Math.Round(stock, 2).ToString))
                             Else
-                                GV.SetRowCellValue(temp(i), GV.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
-                                GV.SetRowCellValue(temp(i), GV.Columns(CallerVerifier.GetString2(-1144212110)), stock)
-                                GV.SetRowCellValue(temp(i), GV.Columns(CallerVerifier.GetString2(-1144123118)),
+                                ItemsGridView.SetRowCellValue(temp(i), ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
+                                ItemsGridView.SetRowCellValue(temp(i), ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), stock)
+                                ItemsGridView.SetRowCellValue(temp(i), ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)),
                                     String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143018213)), Math.Round(qty, 2).ToString, Math.Round(stock, 2).ToString))
                             End If
                         Next

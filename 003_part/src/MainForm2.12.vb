@@ -102,7 +102,7 @@ Partial Public NotInheritable Class MainForm2
             CustomerList.Clear()
             CustomerList.Add(CallerVerifier.GetString2(-1144746660))
 
-            GridView1.OptionsView.ColumnAutoWidth = FlagA
+            ItemsGridView.OptionsView.ColumnAutoWidth = FlagA
             ' Both lists are sized to the schema's field count, so they must be created after the
             ' schema is loaded.
             _originalValues = DataAccess.CreateBlankStrings(_columnLists.Fields.Count)
@@ -525,10 +525,10 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub UpdateColumnCaptions()
-        GridView1.Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetStatusCaption()
+        ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetStatusCaption()
         ' The second caption is built from the first plus a suffix, so the first must be assigned
         ' before this line.
-        GridView1.Columns(CallerVerifier.GetString2(-1144212110)).Caption = GridView1.Columns(CallerVerifier.GetString2(-1144212035)).Caption + CallerVerifier.GetString2(-1143014734)
+        ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)).Caption = ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)).Caption + CallerVerifier.GetString2(-1143014734)
     End Sub
 
     Private Function GetStatusCaption() As String
@@ -576,20 +576,20 @@ Partial Public NotInheritable Class MainForm2
 
 
             ' Both values are rounded to FormLauncher.RoundingDigits before the division.
-            baseValue = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144010416))), FormLauncher.RoundingDigits)
-            partValue = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144122903))), FormLauncher.RoundingDigits)
+            baseValue = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144010416))), FormLauncher.RoundingDigits)
+            partValue = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144122903))), FormLauncher.RoundingDigits)
 
 
 
             ' A zero base writes 0 as the percentage instead of dividing.
             If baseValue = 0.0000 Then
-                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), 0.0000)
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0.0000)
 
             Else
                 ' percent = part * 100 / base. For example, a part of 40 on a base of 250 gives
                 ' 16. Midpoints round away from zero.
                 percent = Math.Round((partValue * 100 / baseValue), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), percent)
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), percent)
             End If
 
         Catch
@@ -651,13 +651,13 @@ Partial Public NotInheritable Class MainForm2
     Public Sub ApplyMarkupToRow(ByVal rowx As Integer)
 
         Try
-            Dim clmtutar As GridColumn = GridView1.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim clmtutar As GridColumn = ItemsGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
             ' This is the order price before tax, rounded to the configured digits.
-            Dim sipfiyat As Decimal = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowx, clmtutar), FormLauncher.RoundingDigits)
+            Dim sipfiyat As Decimal = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(rowx, clmtutar), FormLauncher.RoundingDigits)
 
             'kdv dahil edilmesi
 
-            _taxRate = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowx, GridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
+            _taxRate = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(rowx, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
 
             ' Tax-inclusive price = price + price * rate / 100. For example, 100.00 at a rate of
             ' 18 gives 118.00. The rate is read with 8 digits, so fractional rates keep their
@@ -667,7 +667,7 @@ Partial Public NotInheritable Class MainForm2
             ' The flag is set before the cell is written, so it is already true when the grid
             ' raises its change for that cell.
             IsBodyEdited = True
-            GridView1.SetRowCellValue(rowx, GridView1.Columns(CallerVerifier.GetString2(-1144212110)), AmountE)
+            ItemsGridView.SetRowCellValue(rowx, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), AmountE)
 
 
         Catch

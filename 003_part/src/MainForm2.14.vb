@@ -132,7 +132,7 @@ Partial Public NotInheritable Class MainForm2
                 ItemSearchLookup.Tag = CallerVerifier.GetString2(-1143014858) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1143014582), CallerVerifier.GetString2(-1143014145)) & CallerVerifier.GetString2(-1143014224) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1143014397) & CallerVerifier.GetString2(-1143013910) & CallerVerifier.GetString2(-1143013714) & CallerVerifier.GetString2(-1143013834) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1143013383), False) & CallerVerifier.GetString2(-1144245995)
                 GridHelper.BindSearchLookUpFromQuery(ItemSearchLookup, ItemSearchLookup.View, CStr(ItemSearchLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
                 ItemsGrid.RepositoryItems.Add(ItemSearchLookup)
-                LvView.Columns(CallerVerifier.GetString2(-1144315611)).ColumnEdit = ItemSearchLookup
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)).ColumnEdit = ItemSearchLookup
                 ' A settings value that CSng cannot convert throws here, so the catch shows its
                 ' alert and the view options below are not applied on that call.
                 ItemSearchLookup.View.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397))))
@@ -160,22 +160,22 @@ Partial Public NotInheritable Class MainForm2
                 CategoryLookup.Tag = CallerVerifier.GetString2(-1144246764) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144246381), String.Empty, False) & CallerVerifier.GetString2(-1144246428)
                 GridHelper.BindRepositoryLookUpFromFile(CategoryLookup, CStr(CategoryLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246483), String.Empty, False, 14)
                 ItemsGrid.RepositoryItems.Add(CategoryLookup)
-                LvView.Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = CategoryLookup
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = CategoryLookup
 
                 GroupLookup.Tag = CallerVerifier.GetString2(-1144243024) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144243115), String.Empty, False) & CallerVerifier.GetString2(-1144243137)
                 GridHelper.BindRepositoryLookUpFromFile(GroupLookup, CStr(GroupLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258423), String.Empty, False, 14)
                 ItemsGrid.RepositoryItems.Add(GroupLookup)
-                LvView.Columns(CallerVerifier.GetString2(-1144747068)).ColumnEdit = GroupLookup
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144747068)).ColumnEdit = GroupLookup
 
                 BrandLookup.Tag = CallerVerifier.GetString2(-1143013449) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1143013473) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1143013483) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), String.Empty, False) & CallerVerifier.GetString2(-1143013622)
                 GridHelper.BindRepositoryLookUpFromFile(BrandLookup, CStr(BrandLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144231461), String.Empty, False, 14)
                 ItemsGrid.RepositoryItems.Add(BrandLookup)
-                LvView.Columns(CallerVerifier.GetString2(-1144345480)).ColumnEdit = BrandLookup
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)).ColumnEdit = BrandLookup
 
                 CustomerLookup.Tag = CallerVerifier.GetString2(-1144255011) & DataAccess.LastOpenedName & CallerVerifier.GetString2(-1143013603) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254737), CallerVerifier.GetString2(-1144254727), False) & CallerVerifier.GetString2(-1143013622)
                 GridHelper.BindRepositoryLookUpFromFile(CustomerLookup, CStr(CustomerLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), CallerVerifier.GetString2(-1144254805), False, 14)
                 ItemsGrid.RepositoryItems.Add(CustomerLookup)
-                LvView.Columns(CallerVerifier.GetString2(-1144127086)).ColumnEdit = CustomerLookup
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)).ColumnEdit = CustomerLookup
 
                 CodeEditor = GridHelper.CreatePrecisionTextEdit(FormLauncher.UnitPrecision, FormLauncher.UnitPrecision)
                 ItemsGrid.RepositoryItems.Add(CodeEditor)
@@ -192,17 +192,17 @@ Partial Public NotInheritable Class MainForm2
                 TwoDecimalEditor = GridHelper.CreatePrecisionTextEdit(2, 2)
                 ItemsGrid.RepositoryItems.Add(TwoDecimalEditor)
 
-                LvView.Columns(CallerVerifier.GetString2(-1144123361)).ColumnEdit = TwoDecimalEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)).ColumnEdit = TwoDecimalEditor
                 ' One editor instance serves several columns, so changing the mask or precision of
                 ' AmountEditor, PriceEditor or TwoDecimalEditor changes every column it is
                 ' assigned to.
-                LvView.Columns(CallerVerifier.GetString2(-1144122903)).ColumnEdit = AmountEditor
-                LvView.Columns(CallerVerifier.GetString2(-1144229648)).ColumnEdit = TwoDecimalEditor
-                LvView.Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = CodeEditor
-                LvView.Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = PriceEditor
-                LvView.Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = PriceEditor
-                LvView.Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = AmountEditor
-                LvView.Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = AmountEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144122903)).ColumnEdit = AmountEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144229648)).ColumnEdit = TwoDecimalEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = CodeEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = PriceEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = PriceEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = AmountEditor
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = AmountEditor
 
             End If
         Catch ex As Exception
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub EnsureCalculatedColumns()
         Try
-            If LvView.Columns(CallerVerifier.GetString2(-1144011206)) IsNot Nothing Then Exit Sub
+            If ItemsGridView.Columns(CallerVerifier.GetString2(-1144011206)) IsNot Nothing Then Exit Sub
             Dim column As New DevExpress.XtraGrid.Columns.GridColumn
 
             column.FieldName = CallerVerifier.GetString2(-1144011206)
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class MainForm2
 
             column.VisibleIndex = 8
 
-            LvView.Columns.Add(column)
+            ItemsGridView.Columns.Add(column)
 
             column = New DevExpress.XtraGrid.Columns.GridColumn
             column.FieldName = CallerVerifier.GetString2(-1144745488)
@@ -243,11 +243,11 @@ Partial Public NotInheritable Class MainForm2
             ' after this method returns.
             column.VisibleIndex = 100
             column.OptionsColumn.ShowInCustomizationForm = False
-            LvView.Columns.Add(column)
+            ItemsGridView.Columns.Add(column)
 
-            LvView.Columns(CallerVerifier.GetString2(-1144745529)).OptionsColumn.AllowEdit = False
-            LvView.Columns(CallerVerifier.GetString2(-1144745529)).AppearanceCell.BackColor = Color.LemonChiffon
-            LvView.Columns(CallerVerifier.GetString2(-1144745529)).Caption = CallerVerifier.GetString2(-1144745513)
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144745529)).OptionsColumn.AllowEdit = False
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144745529)).AppearanceCell.BackColor = Color.LemonChiffon
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144745529)).Caption = CallerVerifier.GetString2(-1144745513)
 
             column = New DevExpress.XtraGrid.Columns.GridColumn
             column.FieldName = CallerVerifier.GetString2(-1144745496)
@@ -257,13 +257,13 @@ Partial Public NotInheritable Class MainForm2
             column.OptionsColumn.AllowEdit = True
             ' This is computed when the column is added, so it lands just after that column's
             ' position at that moment; later moves of that column do not carry it along.
-            column.VisibleIndex = LvView.Columns(CallerVerifier.GetString2(-1144122903)).VisibleIndex + 1
+            column.VisibleIndex = ItemsGridView.Columns(CallerVerifier.GetString2(-1144122903)).VisibleIndex + 1
             column.OptionsColumn.ShowInCustomizationForm = False
-            LvView.Columns.Add(column)
+            ItemsGridView.Columns.Add(column)
 
             ' AmountEditor must already exist here, which holds because RefreshReport runs
             ' BuildLookupEditors before ConfigureGridColumns calls this method.
-            LvView.Columns(CallerVerifier.GetString2(-1144745496)).ColumnEdit = AmountEditor
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144745496)).ColumnEdit = AmountEditor
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144127664) + ex.Message.ToString, 10000)
@@ -275,40 +275,40 @@ Partial Public NotInheritable Class MainForm2
             ' This must run first, because the hide and format calls below refer to the columns it
             ' adds.
             EnsureCalculatedColumns()
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144101327))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144745669))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144745488))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144506837))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144745529))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144745651))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1143018658))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1144397672))
-            GridHelper.HideGridColumn(LvView, CallerVerifier.GetString2(-1143016827))
-            LvView.Columns(CallerVerifier.GetString2(-1144506837)).OptionsColumn.AllowEdit = False
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144101327))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144745669))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144745488))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144506837))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144745529))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144745651))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1143018658))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1144397672))
+            GridHelper.HideGridColumn(ItemsGridView, CallerVerifier.GetString2(-1143016827))
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144506837)).OptionsColumn.AllowEdit = False
             ApplyColumnPositions()
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144126548), FormLauncher.UnitPrecision)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144126548), FormLauncher.UnitPrecision)
             ' This column is formatted twice; the call with 2 decimals runs later in this method.
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144746541), FormLauncher.UnitPrecision)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144212035), FormLauncher.QuantityPrecision)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144212110), FormLauncher.QuantityPrecision)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144010416), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144122903), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144745496), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144110079), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144113078), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144123361), 2)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144229648), 2)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144746651), 2)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144745716), 2)
-            GridHelper.FormatNumericColumnDecimals(LvView, CallerVerifier.GetString2(-1144746541), 2)
-            LvView.Columns(CallerVerifier.GetString2(-1144110079)).OptionsColumn.AllowEdit = False
-            LvView.Columns(CallerVerifier.GetString2(-1144125052)).OptionsColumn.AllowEdit = False
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144746541), FormLauncher.UnitPrecision)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144212035), FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144212110), FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144010416), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144122903), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144745496), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144110079), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144113078), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144123361), 2)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144229648), 2)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144746651), 2)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144745716), 2)
+            GridHelper.FormatNumericColumnDecimals(ItemsGridView, CallerVerifier.GetString2(-1144746541), 2)
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144110079)).OptionsColumn.AllowEdit = False
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052)).OptionsColumn.AllowEdit = False
 
-            LvView.Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
 
             ' A Nothing WarehouseCode throws here and skips the rest of the method, showing only
             ' the alert.
-            If FormLauncher.WarehouseCode.Length > 0 Then LvView.Columns(CallerVerifier.GetString2(-1143016839)).Width = 55
+            If FormLauncher.WarehouseCode.Length > 0 Then ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)).Width = 55
 
             If FormLauncher.WarehouseCode.StartsWith(CallerVerifier.GetString2(-1144234618)) Then
                 ' Nothing in this form ever sets this back to False, so once a prefixed code is
@@ -316,8 +316,8 @@ Partial Public NotInheritable Class MainForm2
                 WarehousePrefixed = True
                 ' This runs after ApplyColumnPositions, so it overrides any width that method gave
                 ' the column.
-                LvView.Columns(CallerVerifier.GetString2(-1143016839)).Width = LvView.Columns(CallerVerifier.GetString2(-1144126548)).Width
-                LvView.Columns(CallerVerifier.GetString2(-1143016839)).VisibleIndex = LvView.Columns(CallerVerifier.GetString2(-1144126548)).VisibleIndex + 1
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)).Width = ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)).Width
+                ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)).VisibleIndex = ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)).VisibleIndex + 1
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143029734) + ex.Message.ToString, 10000)
@@ -407,9 +407,9 @@ Partial Public NotInheritable Class MainForm2
             ' Data is loaded before layout and editors because the column lookups that follow need
             ' the columns the data source creates.
             LoadReportData()
-            GridHelper.ApplyColumnLayout(LvView, ColumnLayout, _columnNames)
+            GridHelper.ApplyColumnLayout(ItemsGridView, ColumnLayout, _columnNames)
             BuildLookupEditors()
-            ConfigureGridColumns(LvView)
+            ConfigureGridColumns(ItemsGridView)
             LoadRecord(False, False)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143028015) + ex.Message.ToString, 10000)
@@ -485,33 +485,33 @@ Partial Public NotInheritable Class MainForm2
 
     Private Sub ApplyColumnPositions()
         Try
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144309511), AmountSlotA)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144315611), AmountSlotB)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144123753), AmountSlotC)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144212466), AmountSlotD)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144126548), AmountSlotE)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144212035), AmountSlotF)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144212110), AmountSlotG)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144125052), AmountSlotH)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144123361), AmountSlotI)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144123118), AmountSlotM)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144746504), AmountSlotN)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144010416), AmountSlotO)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144122903), AmountSlotP)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144745496), AmountSlotQ)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144011206), AmountSlotR)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144110079), AmountSlotS)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144113078), AmountSlotT)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144747068), AmountSlotU)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144746541), AmountSlotV)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144745687), AmountSlotW)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144746598), AmountSlotX)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144746651), AmountSlotY)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144309511), AmountSlotA)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144315611), AmountSlotB)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144123753), AmountSlotC)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144212466), AmountSlotD)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144126548), AmountSlotE)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144212035), AmountSlotF)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144212110), AmountSlotG)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144125052), AmountSlotH)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144123361), AmountSlotI)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144123118), AmountSlotM)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144746504), AmountSlotN)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144010416), AmountSlotO)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144122903), AmountSlotP)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144745496), AmountSlotQ)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144011206), AmountSlotR)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144110079), AmountSlotS)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144113078), AmountSlotT)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144747068), AmountSlotU)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144746541), AmountSlotV)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144745687), AmountSlotW)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144746598), AmountSlotX)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144746651), AmountSlotY)
             ' AmountSlotY sets two columns, and slots J, K and L are applied last, after Y.
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144745716), AmountSlotY)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144229648), AmountSlotJ)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144127086), AmountSlotK)
-            GridHelper.SetColumnVisibilityOrWidth(LvView, CallerVerifier.GetString2(-1144345480), AmountSlotL)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144745716), AmountSlotY)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144229648), AmountSlotJ)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144127086), AmountSlotK)
+            GridHelper.SetColumnVisibilityOrWidth(ItemsGridView, CallerVerifier.GetString2(-1144345480), AmountSlotL)
 
             ' The position is still -1 when passed to SetColumnLayout; the increments after each
             ' branch are not read again in this method.
@@ -521,10 +521,10 @@ Partial Public NotInheritable Class MainForm2
                 If FormLauncher.WarehouseCode.StartsWith(CallerVerifier.GetString2(-1144234618)) Then
                     ' The same placement is repeated in ConfigureGridColumns after this method
                     ' returns.
-                    LvView.Columns(CallerVerifier.GetString2(-1143016839)).VisibleIndex = LvView.Columns(CallerVerifier.GetString2(-1144126548)).VisibleIndex + 1
+                    ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)).VisibleIndex = ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)).VisibleIndex + 1
                     position += 1
                 Else
-                    GridHelper.SetColumnLayout(LvView, CallerVerifier.GetString2(-1143016839), 50, position)
+                    GridHelper.SetColumnLayout(ItemsGridView, CallerVerifier.GetString2(-1143016839), 50, position)
                     position += 1
                 End If
             End If

@@ -68,20 +68,20 @@ Partial Public NotInheritable Class MainForm2
 
 	Public Sub ApplyPriceWithTax(adePriceNet As Decimal, aie As Integer)
 		Try
-			cdbSPBPPn = AppHelper.ParseRoundedDecimal(Gridmaterial.GetRowCellValue(aie, Gridmaterial.Columns("Ppn")), 8)
+			cdbSPBPPn = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(aie, ItemsGridView.Columns("Ppn")), 8)
 			' Takes tax out of a gross price. For example, 111 with Ppn 11 gives 111 / 1.11 = 100,
 			' rounded to FormLauncher.RoundingDigits with halves going away from zero. The result
 			' stays in AmountE and is later passed to the item editor.
 			AmountE = Math.Round(adePriceNet / (1 + (cdbSPBPPn / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-			Gridmaterial.SetRowCellValue(aie, Gridmaterial.Columns("Harga"), AmountE)
+			ItemsGridView.SetRowCellValue(aie, ItemsGridView.Columns("Harga"), AmountE)
 		Catch
 		End Try
 	End Sub
 
 	Public Sub SetNetPrice(adeprice As Decimal, aie As Integer)
 		Try
-			Gridmaterial.SetRowCellValue(aie, Gridmaterial.Columns("HargaNetto"), adeprice)
-			RecalculateRow(Gridmaterial.FocusedRowHandle)
+			ItemsGridView.SetRowCellValue(aie, ItemsGridView.Columns("HargaNetto"), adeprice)
+			RecalculateRow(ItemsGridView.FocusedRowHandle)
 		Catch
 		End Try
 	End Sub
@@ -138,13 +138,13 @@ Partial Public NotInheritable Class MainForm2
 			If blnIsInsert Then
 				Dim adeQtyXLS As Decimal, intPOIDXLS As Integer, intDQD As Integer
 
-				For intI = 0 To Gridmaterial.DataRowCount - 1
-					If AppHelper.IsNullOrEmptyValue(Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("POID"))) = True Then
+				For intI = 0 To ItemsGridView.DataRowCount - 1
+					If AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("POID"))) = True Then
 						GoTo NextRow
 					End If
-					intPOIDXLS = CInt(Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("POID")))
-					intDQD = CInt(Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("DQD")))
-					adeQtyXLS = CDec(Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("Qty")))
+					intPOIDXLS = CInt(ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("POID")))
+					intDQD = CInt(ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("DQD")))
+					adeQtyXLS = CDec(ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("Qty")))
 
 					'cek di tabel DSPB jika poid hasil xls belum ada di out
 					Dim intIDRecDPO As Integer
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class MainForm2
 						' The grid quantity is compared with the allocation total for the row's
 						' DQD, not its POID. The row is reported when the two differ.
 						If Not adeQtyXLS = SumAllocatedQty(intDQD) Then
-							strResult += Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("itemName")) & vbCrLf
+							strResult += ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("itemName")) & vbCrLf
 						End If
 					End If
 NextRow:
@@ -208,7 +208,7 @@ NextRow:
 			' decimals; for example 1.23456 is logged as "1.235s".
 			ReportContext.PrintJobRunner.TimingLog += ", validasi item " & Math.Round(astRetEl.TotalSeconds, 3).ToString & "s"
 
-			If Gridmaterial.DataRowCount = 0 Then
+			If ItemsGridView.DataRowCount = 0 Then
 				MessageBox.Show(TranslationModule.Translate("No Row"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Information)
 				Return False
 			End If
@@ -254,10 +254,10 @@ NextRow:
 			'validate row item is null
 			intEmptyCount = 0
 
-			For intI = 0 To Gridmaterial.DataRowCount - 1
+			For intI = 0 To ItemsGridView.DataRowCount - 1
 				' Counts rows with IDQD 0 that do have an item name. Answering No, which is the
 				' default button, cancels.
-				If Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("IDQD")) = 0 And Not (Gridmaterial.GetRowCellValue(intI, Gridmaterial.Columns("itemName")) Is DBNull.Value) Then
+				If ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("IDQD")) = 0 And Not (ItemsGridView.GetRowCellValue(intI, ItemsGridView.Columns("itemName")) Is DBNull.Value) Then
 					intEmptyCount = intEmptyCount + 1
 				End If
 			Next
@@ -306,7 +306,7 @@ NextRow:
 
 		Try
 			'validasi row item
-			If Gridmaterial.DataRowCount = 0 Then
+			If ItemsGridView.DataRowCount = 0 Then
 				XtraMessageBox.Show(TranslationModule.Translate("No Row"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Information)
 				Return False
 			End If
@@ -352,9 +352,9 @@ NextRow:
 			'validate row item is null
 			intEmptyCount = 0
 
-			For intC = 0 To Gridmaterial.DataRowCount - 1
+			For intC = 0 To ItemsGridView.DataRowCount - 1
 				' Counts rows with IDQD 0 and no item name. Any answer other than Yes cancels.
-				If Gridmaterial.GetRowCellValue(intC, Gridmaterial.Columns("IDQD")) = 0 And Gridmaterial.GetRowCellValue(intC, Gridmaterial.Columns("itemName")) Is DBNull.Value Then
+				If ItemsGridView.GetRowCellValue(intC, ItemsGridView.Columns("IDQD")) = 0 And ItemsGridView.GetRowCellValue(intC, ItemsGridView.Columns("itemName")) Is DBNull.Value Then
 					intEmptyCount = intEmptyCount + 1
 				End If
 			Next
@@ -416,8 +416,8 @@ NextRow:
 
 				SalesReports.ProcessIdRecord(ProcessingState.PrimaryRecord.SupplierDocId)
 
-				If Gridmaterial.DataRowCount > 0 Then
-					Dim intAns As Integer = MessageBox.Show(String.Format("Proses save data akan menyimpan sebanyak {0} baris pada tabel dgtid. Lanjutkan?", Gridmaterial.DataRowCount), "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+				If ItemsGridView.DataRowCount > 0 Then
+					Dim intAns As Integer = MessageBox.Show(String.Format("Proses save data akan menyimpan sebanyak {0} baris pada tabel dgtid. Lanjutkan?", ItemsGridView.DataRowCount), "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 					' 6 and 7 are the values of DialogResult.Yes and DialogResult.No. Cancel (2)
 					' falls through and does nothing.
 					If intAns = 6 Then 'if yes
@@ -454,8 +454,8 @@ NextRow:
 			If DataAccess2.RunScriptsWithProgressAndSql(Me, strListSQL, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
 				SalesReports.ProcessIdRecord(ProcessingState.PrimaryRecord.SupplierDocId)
 
-				If Gridmaterial.DataRowCount > 0 Then
-					Dim intR As Integer = XtraMessageBox.Show(String.Format("Pasok SPB number sudah tercipta dengan jumlah unit sebanyak {0}. Apakah Anda ingin push data ke PO tsb?", Gridmaterial.DataRowCount),
+				If ItemsGridView.DataRowCount > 0 Then
+					Dim intR As Integer = XtraMessageBox.Show(String.Format("Pasok SPB number sudah tercipta dengan jumlah unit sebanyak {0}. Apakah Anda ingin push data ke PO tsb?", ItemsGridView.DataRowCount),
 						"Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
 					If intR = DialogResult.Yes Then
@@ -541,7 +541,7 @@ NextRow:
 		Try
 
 			'check data initial
-			intRowCount = Gridmaterial.DataRowCount
+			intRowCount = ItemsGridView.DataRowCount
 
 			'clear related data grid
 			If blnReset Then
@@ -554,10 +554,10 @@ NextRow:
 			ExcludedIds.Clear()
 
 			For intC = 0 To intRowCount - 1
-				CurrentRow = Gridmaterial.GetDataRow(intC)
+				CurrentRow = ItemsGridView.GetDataRow(intC)
 				'cek apakah inbundle atau langsung item?
 				If lsiBundleId_All.Count > 0 Then
-					intRowIndex = AppHelper.ToInt32Safe(Gridmaterial.GetRowCellValue(intC, "itemBundleId"))
+					intRowIndex = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(intC, "itemBundleId"))
 					If intRowIndex > 0 Then
 						ExcludedIds.Add(intRowIndex)
 					End If
@@ -566,14 +566,14 @@ NextRow:
 				' Unchanged rows are skipped, except in insert mode, where every row gets a
 				' script.
 				If CurrentRow.RowState <> DataRowState.Unchanged Or blnIsInsert Then
-					rIndex = AppHelper.ToInt32Safe(Gridmaterial.GetRowCellValue(intC, Gridmaterial.Columns.ColumnByFieldName(strColNameUnitId)))
+					rIndex = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(intC, ItemsGridView.Columns.ColumnByFieldName(strColNameUnitId)))
 
 					' Added rows, insert mode and rows with no unit id take the update-script
 					' path. Modified rows that have a unit id take the insert-script path below.
 					If CurrentRow.RowState = DataRowState.Added Or blnIsInsert Or rIndex = 0 Then
 
-						GridHelper.GetRowValuesByFields(Gridmaterial, intC, _columnNames, lsdQtyBalance)
-						lsdQtyBalance_New.Add(GridHelper.BuildUpdateScript(Gridmaterial, strColNameQtyBalance, strColNameUnitId, cleByItemData, _columnNames, lsdQtyBalance, CustomerList, lsdNote, False))
+						GridHelper.GetRowValuesByFields(ItemsGridView, intC, _columnNames, lsdQtyBalance)
+						lsdQtyBalance_New.Add(GridHelper.BuildUpdateScript(ItemsGridView, strColNameQtyBalance, strColNameUnitId, cleByItemData, _columnNames, lsdQtyBalance, CustomerList, lsdNote, False))
 
 						'Generate Grid Bundle
 						If CStr(FormLauncher.CodeChars(0)) = "ITOLL" And blnIsInsert Then
@@ -608,8 +608,8 @@ NextRow:
 					ElseIf CurrentRow.RowState = DataRowState.Modified And Not blnIsInsert Then
 						If rIndex > 0 Then
 							DataAccess2.FillListFromReader(GroupList, strUnitIdOrder, _columnNames, strColNameUnitId, rIndex, String.Empty, 10)
-							GridHelper.GetRowValuesByFields(Gridmaterial, intC, _columnNames, lsdQtyBalance)
-							lsdQtyBalance_New.Add(GridHelper.BuildInsertScript(Gridmaterial, strColNameQtyBalance, strColNameUnitId, rIndex, cleByItemData, _columnNames, GroupList, lsdQtyBalance, False))
+							GridHelper.GetRowValuesByFields(ItemsGridView, intC, _columnNames, lsdQtyBalance)
+							lsdQtyBalance_New.Add(GridHelper.BuildInsertScript(ItemsGridView, strColNameQtyBalance, strColNameUnitId, rIndex, cleByItemData, _columnNames, GroupList, lsdQtyBalance, False))
 						End If
 					End If
 				End If

@@ -33,19 +33,19 @@ Partial Public NotInheritable Class MainForm2
             Catch
             End Try
         Finally
-            RefreshRowDetails(OrdersGridView.FocusedRowHandle, False)
+            RefreshRowDetails(ItemsGridView.FocusedRowHandle, False)
             If pelatologio Then
-                ShowRowSummary(OrdersGridView.FocusedRowHandle)
+                ShowRowSummary(ItemsGridView.FocusedRowHandle)
             End If
             If ServiceRegistry.GetSlot34() Is Nothing = False Then
                 ' A focused row with no value in this column only raises an alert when the grid
                 ' actually has rows. An empty grid stays silent.
-                If OrdersGridView.GetRowCellValue(OrdersGridView.FocusedRowHandle, OrdersGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is Nothing Then
-                    If OrdersGridView.DataRowCount > 0 Then
+                If ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is Nothing Then
+                    If ItemsGridView.DataRowCount > 0 Then
                         GridHelper.ShowAlertIfEnabled(CallerVerifier.GetString2(-1143024134), 4000)
                     End If
                 Else
-                    ServiceRegistry.GetSlot34().CurrentRecordId = AppHelper.ToInt32Safe(OrdersGridView.GetRowCellValue(OrdersGridView.FocusedRowHandle, OrdersGridView.Columns(CallerVerifier.GetString2(-1144315611))))
+                    ServiceRegistry.GetSlot34().CurrentRecordId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                     ServiceRegistry.GetSlot34().LoadCurrentRecord()
                 End If
             End If
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class MainForm2
 
         Try
             ' An empty grid returns without any message.
-            If OrdersGridView.DataRowCount = 0 Then Exit Sub
+            If ItemsGridView.DataRowCount = 0 Then Exit Sub
 
             daePoleis = New DataSet()
             ' The header query must return at least one row. Every Rows(0) below depends on it,
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class MainForm2
 
             ' The grid source must be a DataView, or DirectCast throws. Working on a copy keeps
             ' the default-filling and the filtering in BuildRowTable off the grid's own table.
-            dtMika = DirectCast(OrdersGridView.DataSource, DataView).Table
+            dtMika = DirectCast(ItemsGridView.DataSource, DataView).Table
             dtMembers = dtMika.Copy
             dtMembers.TableName = CallerVerifier.GetString2(-1144746991)
 
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class MainForm2
                                 cntPrint += 1
                                 ' A successful print updates the grid rows carrying this key
                                 ' through SyncRowValues.
-                                SyncRowValues(OrdersGridView, CInt(dr(CallerVerifier.GetString2(-1144101327))))
+                                SyncRowValues(ItemsGridView, CInt(dr(CallerVerifier.GetString2(-1144101327))))
                             End If
                         End If
 
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class MainForm2
 
                             If statusPrint Then
                                 cntPrint += 1
-                                SyncRowValues(OrdersGridView, CInt(drOle(CallerVerifier.GetString2(-1144101327))))
+                                SyncRowValues(ItemsGridView, CInt(drOle(CallerVerifier.GetString2(-1144101327))))
                             End If
                         End If
 

@@ -84,7 +84,7 @@ Partial Public NotInheritable Class MainForm2
                 IsProcessing = True
 
                 If ExportHelper.InsertGridRow(ItemsGrid,
-                        ItemsView,
+                        ItemsGridView,
                         SearchEdit.Text,
                         CityName,
                         GetStatusCaption(),
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class MainForm2
                             ' Rows.Find needs a primary key on ProductTable. The key comes from
                             ' the focused row, so the flags belong to whichever row has focus
                             ' after the insert.
-                            objRow = TableLoader.ProductTable.Rows.Find(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))))
+                            objRow = TableLoader.ProductTable.Rows.Find(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
 
                             If Not objRow Is Nothing Then
 
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class MainForm2
                             End If
                         Else
 
-                            Dim itemId As Integer = CInt(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))))
+                            Dim itemId As Integer = CInt(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
 
                             ' The item id goes through CInt and invariant formatting before it is
                             ' concatenated, so only integer digits and an optional sign enter the
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class MainForm2
                     ' alone always opens the remove form. useMinus is checked on its own
                     ' afterwards.
                     If useStart And usePlus Then
-                        Dim importo As Decimal = CDec(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144212110))))
+                        Dim importo As Decimal = CDec(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110))))
                         If importo = Decimal.Zero Then
                             OpenAmountEditForm()
 
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class MainForm2
                         End If
 
                     ElseIf useStart Then
-                        Dim importo As Decimal = CDec(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144212110))))
+                        Dim importo As Decimal = CDec(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110))))
                         If importo = Decimal.Zero Then
                             OpenTaxForm()
                         End If
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class MainForm2
 
                 If ShowSummaryOnFocus Then
 
-                    ShowRowSummary(ItemsView.FocusedRowHandle)
+                    ShowRowSummary(ItemsGridView.FocusedRowHandle)
 
                 End If
 
@@ -285,24 +285,24 @@ Partial Public NotInheritable Class MainForm2
             ' objRow stays Nothing.
             If rowHandle <= -1 Then
 
-                ItemsView.CloseEditor()
-                ItemsView.UpdateCurrentRow()
+                ItemsGridView.CloseEditor()
+                ItemsGridView.UpdateCurrentRow()
 
-                rowHandle = ItemsView.FocusedRowHandle
+                rowHandle = ItemsGridView.FocusedRowHandle
 
                 If rowHandle >= 0 Then
 
-                    objRow = ItemsView.GetDataRow(rowHandle)
+                    objRow = ItemsGridView.GetDataRow(rowHandle)
 
                 End If
 
             Else
-                objRow = ItemsView.GetDataRow(rowHandle)
+                objRow = ItemsGridView.GetDataRow(rowHandle)
 
             End If
 
-            If Not AppHelper.IsNullOrEmptyValue(ItemsView.GetRowCellValue(rowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
-                Dim rsv As Integer = CInt(ItemsView.GetRowCellValue(rowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))))
+            If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(rowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
+                Dim rsv As Integer = CInt(ItemsGridView.GetRowCellValue(rowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
 
                 ' With ShowPicker, the grid row is removed before the picker opens. A row still
                 ' being added is cancelled; a stored row is deleted, where an Added row is dropped
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class MainForm2
 
                     If objRow Is Nothing Then
 
-                        ItemsView.CancelUpdateCurrentRow()
+                        ItemsGridView.CancelUpdateCurrentRow()
 
                     Else
 
@@ -356,31 +356,31 @@ Partial Public NotInheritable Class MainForm2
                 Try
 
                     ' This commits the row added by the previous pass before another is added.
-                    ItemsView.CloseEditor()
-                    ItemsView.UpdateCurrentRow()
+                    ItemsGridView.CloseEditor()
+                    ItemsGridView.UpdateCurrentRow()
 
-                    ItemsView.AddNewRow()
+                    ItemsGridView.AddNewRow()
 
-                    ItemsView.FocusedColumn = ItemsView.Columns(CallerVerifier.GetString2(-1144315611))
+                    ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))
 
-                    ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611)), rowFil(CallerVerifier.GetString2(-1144212385)))
+                    ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)), rowFil(CallerVerifier.GetString2(-1144212385)))
 
-                    ItemsView.FocusedColumn = ItemsView.Columns(CallerVerifier.GetString2(-1144126548))
+                    ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))
 
-                    ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144126548)), rowFil(CallerVerifier.GetString2(-1144234618)))
+                    ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), rowFil(CallerVerifier.GetString2(-1144234618)))
 
-                    ItemsView.FocusedColumn = ItemsView.Columns(CallerVerifier.GetString2(-1143016827))
+                    ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1143016827))
 
                     ' The description is cut to 200 characters.
-                    ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(CStr(rowFil(CallerVerifier.GetString2(-1144310788))), 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
+                    ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(CStr(rowFil(CallerVerifier.GetString2(-1144310788))), 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
 
-                    ItemsView.FocusedColumn = ItemsView.Columns(CallerVerifier.GetString2(-1144397672))
+                    ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1144397672))
 
-                    ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144397672)), rowFil(CallerVerifier.GetString2(-1144310804)))
+                    ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144397672)), rowFil(CallerVerifier.GetString2(-1144310804)))
 
 
-                    ItemsView.ClearSelection()
-                    ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+                    ItemsGridView.ClearSelection()
+                    ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
 
 
                     ItemsGrid.Select()
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class MainForm2
 
         ' An empty grid returns an empty string without writing a file. A failure also returns an
         ' empty string; success returns the saved name.
-        If ItemsView.DataRowCount = 0 Then
+        If ItemsGridView.DataRowCount = 0 Then
 
             Return String.Empty
 
@@ -520,7 +520,7 @@ Partial Public NotInheritable Class MainForm2
 
             ' Datatable righe
 
-            ItemTable = CType(ItemsView.DataSource, DataView).Table
+            ItemTable = CType(ItemsGridView.DataSource, DataView).Table
             ' ItemTable is the grid's own table. The rename and the null filling below change the
             ' live data, not a copy.
             ItemTable.TableName = CallerVerifier.GetString2(-1144746991)
@@ -591,9 +591,9 @@ Partial Public NotInheritable Class MainForm2
 
             ItemsGrid.DataSource = ExportDataSet.Tables(CallerVerifier.GetString2(-1144746991))
 
-            GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144747068))
-            GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144127086))
-            GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144345480))
+            GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144747068))
+            GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144127086))
+            GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144345480))
 
             ' A problem assigning this table is ignored, so the rest of the import still
             ' completes.
@@ -648,9 +648,9 @@ Partial Public NotInheritable Class MainForm2
 
             ItemsGrid.DataSource = ExportDataSet.Tables(CallerVerifier.GetString2(-1144746991))
 
-            GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144747068))
-            GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144127086))
-            GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144345480))
+            GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144747068))
+            GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144127086))
+            GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144345480))
 
             AppHost.FileSystemHelper.FileSystem.DeleteFile(fileName)
 
@@ -676,7 +676,7 @@ Partial Public NotInheritable Class MainForm2
     Public Sub ExportRevisioned()
 
         ' An empty grid exits without a message or a file.
-        If ItemsView.DataRowCount = 0 Then
+        If ItemsGridView.DataRowCount = 0 Then
 
             Exit Sub
 
@@ -686,7 +686,7 @@ Partial Public NotInheritable Class MainForm2
 
             ExportDataSet = New DataSet
 
-            ItemTable = CType(ItemsView.DataSource, DataView).Table
+            ItemTable = CType(ItemsGridView.DataSource, DataView).Table
             ItemTable.TableName = CallerVerifier.GetString2(-1144746991)
 
             For Each rig As DataRow In ItemTable.Rows

@@ -30,9 +30,9 @@ Partial Public NotInheritable Class MainForm2
                 LoadReportData()
             Else
                 ItemsGrid.DataSource = DataFileSet.Tables(CallerVerifier.GetString2(-1144746991))
-                GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144747068))
-                GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144127086))
-                GridHelper.ClearZeroCellValues(ItemsView, CallerVerifier.GetString2(-1144345480))
+                GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144747068))
+                GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144127086))
+                GridHelper.ClearZeroCellValues(ItemsGridView, CallerVerifier.GetString2(-1144345480))
             End If
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1143022788) + ex.Message.ToString, CallerVerifier.GetString2(-1144101147))
@@ -49,8 +49,8 @@ Partial Public NotInheritable Class MainForm2
         Try
             If isNew = True Then PrepareNewRecord()
             DataFileSet = New DataSet()
-            If Not ItemsView.DataSource Is Nothing Then
-                ItemTable = DirectCast(ItemsView.DataSource, DataView).Table
+            If Not ItemsGridView.DataSource Is Nothing Then
+                ItemTable = DirectCast(ItemsGridView.DataSource, DataView).Table
                 For Each row As DataRow In ItemTable.Rows
                     DataAccess.FillNullColumnsWithDefaults(row, False)
                 Next
@@ -129,12 +129,12 @@ Partial Public NotInheritable Class MainForm2
                 ServiceRegistry.GetSlot02.InfoEdit.Text = FilterEdit.Text
                 If LogMessage.Length = 0 Then ServiceRegistry.GetSlot02.ItemPicture.Image = Nothing
                 Dim picturePath As String
-                If AppHelper.IsNullOrEmptyValue(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611)))) = True Then Exit Sub
-                ServiceRegistry.GetSlot02.ItemNameLabel.Text = ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144123753)))
-                ServiceRegistry.GetSlot02.QuantityEdit.EditValue = ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144126548)))
-                ServiceRegistry.GetSlot02.PriceEdit.EditValue = ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144212110)))
-                ServiceRegistry.GetSlot02.AmountEdit.EditValue = ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144113078)))
-                picturePath = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1143022168) & ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))))
+                If AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) = True Then Exit Sub
+                ServiceRegistry.GetSlot02.ItemNameLabel.Text = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)))
+                ServiceRegistry.GetSlot02.QuantityEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)))
+                ServiceRegistry.GetSlot02.PriceEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)))
+                ServiceRegistry.GetSlot02.AmountEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144113078)))
+                picturePath = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1143022168) & ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                 If LogMessage.Length = 0 Then
                     If File.Exists(picturePath) Then
                         ServiceRegistry.GetSlot02.ItemPicture.Image = System.Drawing.Image.FromFile(picturePath)
@@ -146,21 +146,21 @@ Partial Public NotInheritable Class MainForm2
                 ServiceRegistry.GetSlot03.CodeEdit.EditValue = CodeEdit.EditValue
                 ServiceRegistry.GetSlot03.TotalEdit.EditValue = PathEdit.EditValue
                 ServiceRegistry.GetSlot03.InfoEdit.Text = FilterEdit.Text
-                CopyGridData(ItemsView, ServiceRegistry.GetSlot03.ItemsView)
+                CopyGridData(ItemsGridView, ServiceRegistry.GetSlot03.ItemsGridView)
                 Dim column As GridColumn
-                For Each column In ServiceRegistry.GetSlot03.ItemsView.Columns
+                For Each column In ServiceRegistry.GetSlot03.ItemsGridView.Columns
                     If ItemNames.Contains(column.FieldName) Then
                         column.Visible = True
-                        column.Width = ItemsView.Columns(column.FieldName).Width
-                        column.Caption = ItemsView.Columns(column.FieldName).Caption
-                        column.DisplayFormat.FormatType = ItemsView.Columns(column.FieldName).DisplayFormat.FormatType
-                        column.DisplayFormat.FormatString = ItemsView.Columns(column.FieldName).DisplayFormat.FormatString
-                        column.AppearanceCell.TextOptions.HAlignment = ItemsView.Columns(column.FieldName).AppearanceCell.TextOptions.HAlignment
+                        column.Width = ItemsGridView.Columns(column.FieldName).Width
+                        column.Caption = ItemsGridView.Columns(column.FieldName).Caption
+                        column.DisplayFormat.FormatType = ItemsGridView.Columns(column.FieldName).DisplayFormat.FormatType
+                        column.DisplayFormat.FormatString = ItemsGridView.Columns(column.FieldName).DisplayFormat.FormatString
+                        column.AppearanceCell.TextOptions.HAlignment = ItemsGridView.Columns(column.FieldName).AppearanceCell.TextOptions.HAlignment
                     Else
                         column.Visible = False
                     End If
                 Next
-                ServiceRegistry.GetSlot03.ItemsView.MakeRowVisible(ItemsView.FocusedRowHandle)
+                ServiceRegistry.GetSlot03.ItemsGridView.MakeRowVisible(ItemsGridView.FocusedRowHandle)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143022189) + ex.Message.ToString, 10000)
@@ -339,8 +339,8 @@ Partial Public NotInheritable Class MainForm2
 
     Private Sub ShowRowSummary(ByVal rowHandle As Integer)
         Try
-            CustomerDisplay.Write(1, 1, AppHelper.FixedWidthUpper(ItemsView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144123753))))
-            Dim summaryText As String = Math.Round(ItemsView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144126548)), 2).ToString + CallerVerifier.GetString2(-1143037950) + Math.Round(ItemsView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144212110)), 2).ToString + CallerVerifier.GetString2(-1144252835) + Math.Round(ItemsView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144113078)), 2).ToString
+            CustomerDisplay.Write(1, 1, AppHelper.FixedWidthUpper(ItemsGridView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144123753))))
+            Dim summaryText As String = Math.Round(ItemsGridView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144126548)), 2).ToString + CallerVerifier.GetString2(-1143037950) + Math.Round(ItemsGridView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144212110)), 2).ToString + CallerVerifier.GetString2(-1144252835) + Math.Round(ItemsGridView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144113078)), 2).ToString
             CustomerDisplay.Write(2, 1, AppHelper.FixedWidthUpper(summaryText))
         Catch
 

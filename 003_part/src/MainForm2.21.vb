@@ -11,12 +11,12 @@ Partial Public NotInheritable Class MainForm2
         Try
 
             ' Closes the cell editor so the row count and values include the edit in progress.
-            ColumnView1.CloseEditor()
-            If ColumnView1.UpdateCurrentRow() Then
+            ItemsGridView.CloseEditor()
+            If ItemsGridView.UpdateCurrentRow() Then
 
                 Try
 
-                    If ColumnView1.DataRowCount = 0 Then
+                    If ItemsGridView.DataRowCount = 0 Then
                         Call GridHelper.ShowTimedAlert("ไม่พบรายการสินค้า", 10000)
                         Return False
                     End If

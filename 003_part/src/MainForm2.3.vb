@@ -171,7 +171,7 @@ Partial Public NotInheritable Class MainForm2
             ' A missing modelid falls back to -1. OnFormLoad only calls this method when modelid
             ' is above -1 and a port name is set.
             ScaleDevice = New WeighingScale(CType(Convert.ToInt32(DataAccess.SettingsKey.GetValue("modelid", -1)), ScaleMode))
-            ScaleDevice.port.PortName = DataAccess.SettingsKey.GetValue("akpp", String.Empty)
+            ScaleDevice.GetPort().PortName = DataAccess.SettingsKey.GetValue("akpp", String.Empty)
             ' Each divisor falls back to 0 when its key is missing.
             ScaleDevice.SetWeightDivisor(Convert.ToInt32(DataAccess.SettingsKey.GetValue("acpbdp", "0")))
             ScaleDevice.SetQuantityDivisor(Convert.ToInt32(DataAccess.SettingsKey.GetValue("acpwt", "0")))
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class MainForm2
         Try
             ' A failed reading is ignored, so one bad update does not break later value-change
             ' events.
-            ScaleDevice.SetControlText(ScaleDevice.GetWeight(), ServiceRegistry.GetSlot89().WeightDisplay)
+            ScaleDevice.SetControlText(ScaleDevice.GetWeight(), ServiceRegistry.GetSlot89().TextEdit6)
         Catch
         End Try
     End Sub

@@ -156,10 +156,10 @@ Partial Public NotInheritable Class MainForm2
 
         Try
 
-            Dim rowHandle As Integer = ItemsView.FocusedRowHandle
-            Dim txt As String = CStr(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, CallerVerifier.GetString2(-1144123753)))
+            Dim rowHandle As Integer = ItemsGridView.FocusedRowHandle
+            Dim txt As String = CStr(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, CallerVerifier.GetString2(-1144123753)))
 
-            If RemoveSelectedRows(ItemsView, _selectedKeys, _keyFieldName) = True Then
+            If RemoveSelectedRows(ItemsGridView, _selectedKeys, _keyFieldName) = True Then
 
                 Try
                     ' A pole display failure is swallowed here so it cannot undo or block the row
@@ -173,12 +173,12 @@ Partial Public NotInheritable Class MainForm2
                 Catch ex As Exception
                 End Try
 
-                If ItemsView.DataRowCount > 0 Then
+                If ItemsGridView.DataRowCount > 0 Then
 
-                    If ItemsView.DataRowCount > rowHandle Then
+                    If ItemsGridView.DataRowCount > rowHandle Then
                         FocusRow(rowHandle)
                     Else
-                        FocusRow(ItemsView.DataRowCount - 1)
+                        FocusRow(ItemsGridView.DataRowCount - 1)
                     End If
 
                 End If
@@ -203,9 +203,9 @@ Partial Public NotInheritable Class MainForm2
 
             If rowHandle >= 0 Then
 
-                ItemsView.FocusedRowHandle = rowHandle
-                ItemsView.ClearSelection()
-                ItemsView.SelectRow(rowHandle)
+                ItemsGridView.FocusedRowHandle = rowHandle
+                ItemsGridView.ClearSelection()
+                ItemsGridView.SelectRow(rowHandle)
                 ItemsGrid.Select()
 
             End If
@@ -223,11 +223,11 @@ Partial Public NotInheritable Class MainForm2
         Try
 
             ' This stops at handle 0, so the focus never moves above the first data row.
-            If ItemsView.FocusedRowHandle > 0 Then
+            If ItemsGridView.FocusedRowHandle > 0 Then
 
-                ItemsView.FocusedRowHandle -= 1
-                ItemsView.ClearSelection()
-                ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+                ItemsGridView.FocusedRowHandle -= 1
+                ItemsGridView.ClearSelection()
+                ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
                 ItemsGrid.Select()
 
             End If
@@ -245,11 +245,11 @@ Partial Public NotInheritable Class MainForm2
         Try
 
             ' This stops at DataRowCount - 1. On an empty grid the condition is false.
-            If ItemsView.FocusedRowHandle < (ItemsView.DataRowCount - 1) Then
+            If ItemsGridView.FocusedRowHandle < (ItemsGridView.DataRowCount - 1) Then
 
-                ItemsView.FocusedRowHandle += 1
-                ItemsView.ClearSelection()
-                ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+                ItemsGridView.FocusedRowHandle += 1
+                ItemsGridView.ClearSelection()
+                ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
                 ItemsGrid.Select()
 
             End If
@@ -287,13 +287,13 @@ Partial Public NotInheritable Class MainForm2
             _isClean = False
             ' The current value is parsed and rounded to 8 places before the delta is added.
             ' Example: 2.5 + 1 stores 3.5.
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144126548)), AppHelper.ParseRoundedDecimal(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144126548))), 8) + miktar)
-            ItemsView.ClearSelection()
-            ItemsView.SelectRow(ItemsView.FocusedRowHandle)
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))), 8) + miktar)
+            ItemsGridView.ClearSelection()
+            ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
             ItemsGrid.Select()
             ' Amounts are recalculated only after the new quantity is stored, so this must stay
             ' after SetRowCellValue.
-            UpdateRowAmounts(ItemsView.FocusedRowHandle, False)
+            UpdateRowAmounts(ItemsGridView.FocusedRowHandle, False)
 
         Catch ex As Exception
         End Try
@@ -336,10 +336,10 @@ Partial Public NotInheritable Class MainForm2
 
         Try
 
-            If ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
+            If ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
                 Return 0
             Else
-                Return CDec(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144126548))))
+                Return CDec(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch ex As Exception
             Return 0
@@ -351,12 +351,12 @@ Partial Public NotInheritable Class MainForm2
 
         Try
 
-            If ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
+            If ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
                 Return 0
             Else
                 ' AwayFromZero rounding to 3 places gives 1.2345 -> 1.235 and -1.2345 -> -1.235.
                 ' Default banker's rounding would give 1.234.
-                Return Math.Round(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144212110))), 3, MidpointRounding.AwayFromZero)
+                Return Math.Round(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110))), 3, MidpointRounding.AwayFromZero)
             End If
         Catch ex As Exception
             Return 0
@@ -371,11 +371,11 @@ Partial Public NotInheritable Class MainForm2
 
         Try
 
-            If ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
+            If ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
                 Return 0
             Else
                 ' CInt rounds half to even, so 2.5 becomes 2 and 3.5 becomes 4.
-                Return CInt(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144315611))))
+                Return CInt(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
             End If
         Catch ex As Exception
             Return 0
@@ -389,10 +389,10 @@ Partial Public NotInheritable Class MainForm2
     Private Function GetCellString() As String
 
         Try
-            If ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144123753))) Is DBNull.Value Then
+            If ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753))) Is DBNull.Value Then
                 Return CStr(0)
             Else
-                Return CStr(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144123753))))
+                Return CStr(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753))))
             End If
         Catch ex As Exception
             Return CStr(0)

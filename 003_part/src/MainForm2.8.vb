@@ -7,8 +7,8 @@ Partial Public NotInheritable Class MainForm2
         Try
             ' CInt throws when the focused row has no value in NrIdHin. The empty Catch then makes
             ' the button do nothing, with no message.
-            Dim idh As Integer = CInt(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("NrIdHin")))
-            FormLauncher.OpenRepositoryLookUpGrid(Me, idh, ItemsGrid, String.Empty, Nothing, False, Nothing, ItemsView, Nothing, Nothing)
+            Dim idh As Integer = CInt(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
+            FormLauncher.OpenRepositoryLookUpGrid(Me, idh, ItemsGrid, String.Empty, Nothing, False, Nothing, ItemsGridView, Nothing, Nothing)
         Catch
         End Try
     End Sub
@@ -210,14 +210,14 @@ Partial Public NotInheritable Class MainForm2
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143073316)) Then
                     ' ToInt32Safe is used here, where OpenSelectedRecord uses CInt, which throws
                     ' when there is no usable focused value.
-                    Dim idh As Integer = AppHelper.ToInt32Safe(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("NrIdHin")))
+                    Dim idh As Integer = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
                     Dim M As New ItemSelectionForm2(ItemButtonWidth, CountR, CountS, FlagL, ItemImageKey, ItemTooltip, ItemGroupName, CStr(SelectedCategory), idh)
                     Me.AddOwnedForm(M)
                     M.Show()
                 End If
             Else
                 ' SelectedId is set before LoadItems so the reload uses the currently focused row.
-                ServiceRegistry.GetSlot34().SelectedId = AppHelper.ToInt32Safe(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("NrIdHin")))
+                ServiceRegistry.GetSlot34().SelectedId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
                 ServiceRegistry.GetSlot34().LoadItems()
             End If
         Catch

@@ -532,12 +532,12 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Tag is written into the utilizatoruser_id column of the focused row of ItemsView.
+    ''' Tag is written into the utilizatoruser_id column of the focused row of ItemsGridView.
     ''' </summary>
     Private Sub OnApplyTagToCellClick(sender As Object, e As EventArgs)
         Try
             Dim button As SimpleButton = CType(sender, SimpleButton)
-            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("utilizatoruser_id"), button.Tag)
+            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("utilizatoruser_id"), button.Tag)
         Catch
         Finally
             If _viewMode = 7 Then SetResultsPageVisible(True)

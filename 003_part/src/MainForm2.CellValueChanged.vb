@@ -55,12 +55,12 @@ Partial Public NotInheritable Class MainForm2
 
                 IsEnabledJ = True
 
-                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611)), RowIndex)
+                ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)), RowIndex)
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1143027767) Then
 
-                If Not AppHelper.IsNullOrEmptyValue(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611)))) Then
-                    intmtrid = CInt(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611))))
+                If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
+                    intmtrid = CInt(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                 End If
                 If intmtrid > 0 Then
                     sitmtitl = String.Empty
@@ -210,26 +210,26 @@ Partial Public NotInheritable Class MainForm2
                         End If
                         If VariantTitle.Length = 0 Then VariantTitle = sitmtitl
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123753)), VariantTitle)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)), VariantTitle)
                         If CounterA = 0 Then CounterA = xftax
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212466)), CounterA)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212466)), CounterA)
                         curmassedit = True
-                        If DefaultAmount2 = 0 Then GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), itemDiscount)
+                        If DefaultAmount2 = 0 Then ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), itemDiscount)
                         curdiscdel = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), variantQty)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), variantQty)
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(xAD_IDMONAD_MIKTH = 0, DBNull.Value, xAD_IDMONAD_MIKTH))
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144747068)), IIf(xAD_IDMONAD_MIKTH = 0, DBNull.Value, xAD_IDMONAD_MIKTH))
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144229648)), xcusid)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144229648)), xcusid)
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(Filter, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(Filter, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144397672)), xFPA_KATH_minid)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144397672)), xFPA_KATH_minid)
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144127086)), IIf(intaxopt_ = 0, DBNull.Value, intaxopt_))
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), IIf(intaxopt_ = 0, DBNull.Value, intaxopt_))
                     Else
                         linkedItemId = 0
                         If MainMenuHelper.IsLoggedIn Then
@@ -251,25 +251,25 @@ Partial Public NotInheritable Class MainForm2
                         End If
                         If linkedItemId = 0 Then
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123753)), sitmtitl)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)), sitmtitl)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212466)), xftax)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212466)), xftax)
                             curmassedit = True
-                            If DefaultAmount2 = 0 Then GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), itemDiscount)
+                            If DefaultAmount2 = 0 Then ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), itemDiscount)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(xAD_IDMONAD_MIKTH = 0, DBNull.Value, xAD_IDMONAD_MIKTH))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144747068)), IIf(xAD_IDMONAD_MIKTH = 0, DBNull.Value, xAD_IDMONAD_MIKTH))
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
                             curdiscdel = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144229648)), xcusid)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144229648)), xcusid)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(Filter, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(Filter, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144397672)), xFPA_KATH_minid)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144397672)), xFPA_KATH_minid)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144127086)), IIf(intaxopt_ = 0, DBNull.Value, intaxopt_))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), IIf(intaxopt_ = 0, DBNull.Value, intaxopt_))
                         Else
                             If MainMenuHelper.IsLoggedIn Then
                             Else
@@ -303,26 +303,26 @@ Partial Public NotInheritable Class MainForm2
                             End If
                             If VariantTitle.Length = 0 Then VariantTitle = sitmtitl
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123753)), VariantTitle)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)), VariantTitle)
                             If CounterA = 0 Then CounterA = xftax
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212466)), CounterA)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212466)), CounterA)
                             curmassedit = True
-                            If DefaultAmount2 = 0 Then GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), itemDiscount)
+                            If DefaultAmount2 = 0 Then ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), itemDiscount)
                             curdiscdel = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), variantQty)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), variantQty)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(xAD_IDMONAD_MIKTH = 0, DBNull.Value, xAD_IDMONAD_MIKTH))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144747068)), IIf(xAD_IDMONAD_MIKTH = 0, DBNull.Value, xAD_IDMONAD_MIKTH))
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144229648)), xcusid)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144229648)), xcusid)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(Filter, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016827)), AppHelper.TruncateWithWarning(Filter, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty))
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144397672)), xFPA_KATH_minid)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144397672)), xFPA_KATH_minid)
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144127086)), IIf(intaxopt_ = 0, DBNull.Value, intaxopt_))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), IIf(intaxopt_ = 0, DBNull.Value, intaxopt_))
                         End If
                     End If
 
@@ -330,25 +330,25 @@ Partial Public NotInheritable Class MainForm2
                     If MainMenuHelper.IsLoggedIn Then PercentValue = ReadAmountByIndex(CInt(intmtrid.ToString())) Else PercentValue = LookupAmount(CInt(intmtrid.ToString()))
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517303), 1) = 1 Then basePrice = ProcessingState.ExcludeVat(basePriceGross, ItemTaxRate) Else basePrice = basePrice
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052)), PercentValue)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052)), PercentValue)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), itemNotes)
                     If itemDiscount = -999 Then
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
                     ElseIf FormLauncher.IsVisibleOnly Then
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                         Dim discountAmount As Decimal = 0D
                         amountText = String.Empty
                         ExportHelper.BuildAmountDescription(DefaultAmount2, SecondaryAmount, itemDiscount, xDiscount_Mer, discountAmount, amountText, ProcessingState.PrimaryRecord.AccountId, intmtrid, PriceListId, MaxValue)
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), discountAmount)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), discountAmount)
                         If FormLauncher.AllowEdit And amountText <> String.Empty Then
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), amountText)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), amountText)
                         End If
                     Else
                         If (CityName.Length > 0 Or FormLauncher.IsBusy) And FormLauncher.ShowTotals And CountTotal > 0 And HasSelection Then
@@ -365,111 +365,111 @@ Partial Public NotInheritable Class MainForm2
                             priceSign = 1
                             If PriorityC > 0 And intmtrid = ReturnItemId Then priceSign = -1
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice * priceSign, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice * priceSign, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                         ElseIf (CityName.Length > 0 Or FormLauncher.IsBusy) And (AmountA > 0 Or AmountB > 0) Then
                             If Not IsFlagged Then
                                 curmassedit = True
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(AmountA, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(AmountA, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                             Else
                                 curmassedit = True
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                             End If
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), AmountB)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), AmountB)
                             curmassedit = True
                             If DescriptionColumn = CallerVerifier.GetString2(-1144123118) Then
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), ExportHelper.BuildReportSql(intmtrid, ProcessingState.PrimaryRecord.AccountId, CountTotal, IsFlagged, ProcessingState.PrimaryRecord.DocumentDate))
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), ExportHelper.BuildReportSql(intmtrid, ProcessingState.PrimaryRecord.AccountId, CountTotal, IsFlagged, ProcessingState.PrimaryRecord.DocumentDate))
                             Else
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123753)), GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123753))) + CallerVerifier.GetString2(-1144120496) & ExportHelper.BuildReportSql(intmtrid, ProcessingState.PrimaryRecord.AccountId, CountTotal, IsFlagged, ProcessingState.PrimaryRecord.DocumentDate))
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)), ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753))) + CallerVerifier.GetString2(-1144120496) & ExportHelper.BuildReportSql(intmtrid, ProcessingState.PrimaryRecord.AccountId, CountTotal, IsFlagged, ProcessingState.PrimaryRecord.DocumentDate))
                             End If
                         Else
                             If Not IsFlagged Then
                                 curmassedit = True
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
                             Else
                                 curmassedit = True
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(basePrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                             End If
                             curmassedit = True
-                            If DefaultAmount2 <> 0 Then GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), DefaultAmount2)
+                            If DefaultAmount2 <> 0 Then ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), DefaultAmount2)
                         End If
                     End If
-                    PercentValue = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
-                    AmountE = Math.Round(AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) +
-                        AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (PercentValue / 100),
+                    PercentValue = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
+                    AmountE = Math.Round(AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) +
+                        AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (PercentValue / 100),
                         FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212110)), AmountE)
-                    If PercentValue = 0 And GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144127086))) Is DBNull.Value Then
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), AmountE)
+                    If PercentValue = 0 And ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086))) Is DBNull.Value Then
                         If CountFinal > 0 Then
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), CountFinal)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)), CountFinal)
                         ElseIf DefaultVatId > 0 Then
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), DefaultVatId)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)), DefaultVatId)
                         Else
                             If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then
                                 curmassedit = True
-                                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
+                                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                             End If
                         End If
                     End If
                     curdiscdel = False
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
 
                 Else
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123753)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)), DBNull.Value)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212466)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212466)), DBNull.Value)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144122903)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144122903)), 0.0)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144747068)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144747068)), DBNull.Value)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143018658)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143018658)), 0.0)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144229648)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144229648)), 0.0)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144127086)), DBNull.Value)
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212110)), 0.0)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), 0.0)
                 End If
                 If Not IsEnabledJ Then
                     curmassedit = True
-                    GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144309511)), DBNull.Value)
+                    ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144309511)), DBNull.Value)
                 End If
-                GridView1.FocusedColumn = GridView1.Columns(CallerVerifier.GetString2(-1144126548))
-                GridView1.UpdateCurrentRow()
-                GridView1.ShowEditor()
+                ItemsGridView.FocusedColumn = ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))
+                ItemsGridView.UpdateCurrentRow()
+                ItemsGridView.ShowEditor()
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225093) Then
 
-                unitCost = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1143026887) & GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611))))
+                unitCost = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1143026887) & ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                 curmassedit = True
-                GridView1.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1143018658), unitCost * GridView1.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144126548)))
+                ItemsGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1143018658), unitCost * ItemsGridView.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144126548)))
 
                 If UseUnitFactor Then
-                    If Not AppHelper.IsNullOrEmptyValue(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611)))) Then
-                        intmtrid = CInt(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611))))
+                    If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
+                        intmtrid = CInt(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                     End If
                     AmountC = itmDiscount(intmtrid)
                     If AmountC = 0 Then
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016839)), 0.0)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)), 0.0)
                     Else
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016839)), GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548))) / AmountC)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)), ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))) / AmountC)
                     End If
                 End If
 
@@ -484,16 +484,16 @@ Partial Public NotInheritable Class MainForm2
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144889558) Then
 
                 If UseUnitFactor Then
-                    If Not AppHelper.IsNullOrEmptyValue(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611)))) Then
-                        intmtrid = CInt(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144315611))))
+                    If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
+                        intmtrid = CInt(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                     End If
                     AmountC = itmDiscount(intmtrid)
                     If AmountC = 0 Then
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), 0.0)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), 0.0)
                     Else
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016839))) * AmountC)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839))) * AmountC)
                     End If
                     RecalculateRow(e.RowHandle)
                 End If
@@ -503,23 +503,23 @@ Partial Public NotInheritable Class MainForm2
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225128) Then
 
-                PercentValue = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
-                AmountE = Math.Round(AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) +
-                    AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (PercentValue / 100),
+                PercentValue = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
+                AmountE = Math.Round(AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) +
+                    AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (PercentValue / 100),
                     FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
                 curmassedit = True
-                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212110)), AmountE)
-                If PercentValue = 0 And GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144127086))) Is DBNull.Value Then
+                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), AmountE)
+                If PercentValue = 0 And ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086))) Is DBNull.Value Then
                     If CountFinal > 0 Then
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), CountFinal)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)), CountFinal)
                     ElseIf DefaultVatId > 0 Then
                         curmassedit = True
-                        GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), DefaultVatId)
+                        ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)), DefaultVatId)
                     Else
                         If InvoiceModels.Status.AD_FPA_EKTOS_Id_Default.HasValue Then
                             curmassedit = True
-                            GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
+                            ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                         End If
                     End If
                 End If
@@ -531,10 +531,10 @@ Partial Public NotInheritable Class MainForm2
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225154) Then
 
-                PercentValue = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
+                PercentValue = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
                 AmountE = Math.Round(AppHelper.ParseRoundedDecimal(e.Value, FormLauncher.RoundingDigits) / (1 + PercentValue / 100), FormLauncher.RoundingDigits)
                 curmassedit = True
-                GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), AmountE)
+                ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212035)), AmountE)
                 RecalculateRow(e.RowHandle)
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144886021) Then
