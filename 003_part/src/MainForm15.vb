@@ -802,7 +802,7 @@ Public Class MainForm15
                 Dim l_db As Integer = 0
                 Dim l_azonosito As Integer = 0
                 If GridHelper.ValidateLookUpEdit(RightLookup, String.Empty, False, False) Then l_azonosito = CInt(RightLookup.EditValue)
-                ExportHelper.AddItemByCode(MainGrid, MainView, InputEdit.Text, _categoryLabel, GetPriceCaption(), False, True, True, l_db, l_azonosito, FormLauncher.LineCount, 0, True, CallerVerifier.GetString2(-1144853677), Today.Date, 0, 0, 0, 0, False, 0, String.Empty, 0, String.Empty, 0, 0, 0)
+                ExportHelper.AddItemRow(MainGrid, MainView, InputEdit.Text, _categoryLabel, GetPriceCaption(), False, True, True, l_db, l_azonosito, FormLauncher.LineCount, 0, True, CallerVerifier.GetString2(-1144853677), Today.Date, 0, 0, 0, 0, False, 0, String.Empty, 0, String.Empty, 0, 0, 0)
             Catch
             Finally
                 InputEdit.Text = String.Empty

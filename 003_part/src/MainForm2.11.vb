@@ -138,7 +138,7 @@ Partial Public NotInheritable Class MainForm2
 
                         ' The alert appears only when TrackSelectedKeys returns True for the
                         ' selected lines.
-                        If TrackSelectedKeys(ItemsGridView, _selectedKeys, selectionKey) = True Then
+                        If DeleteSelectedItems(ItemsGridView, _selectedKeys, selectionKey) = True Then
                             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144889967), False) = 0 Then
                                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143017772)), Math.Round(qty, 2).ToString, Math.Round(stock, 2).ToString), 5000)
                             Else

@@ -33,7 +33,7 @@ Partial Public NotInheritable Class MainForm2
             Catch
             End Try
         Finally
-            RefreshRowDetails(ItemsGridView.FocusedRowHandle, False)
+            ApplyQuantityPrice(ItemsGridView.FocusedRowHandle, False)
             If pelatologio Then
                 ShowRowSummary(ItemsGridView.FocusedRowHandle)
             End If

@@ -83,7 +83,7 @@ Partial Public NotInheritable Class MainForm2
 
                 IsProcessing = True
 
-                If ExportHelper.InsertGridRow(ItemsGrid,
+                If ExportHelper.AddItemRow(ItemsGrid,
                         ItemsGridView,
                         SearchEdit.Text,
                         CityName,

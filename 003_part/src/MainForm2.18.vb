@@ -146,9 +146,9 @@ Partial Public NotInheritable Class MainForm2
                 ServiceRegistry.GetSlot03.CodeEdit.EditValue = CodeEdit.EditValue
                 ServiceRegistry.GetSlot03.TotalEdit.EditValue = PathEdit.EditValue
                 ServiceRegistry.GetSlot03.InfoEdit.Text = FilterEdit.Text
-                CopyGridData(ItemsGridView, ServiceRegistry.GetSlot03.ItemsGridView)
+                CopyGridData(ItemsGridView, ServiceRegistry.GetSlot03.ItemsView)
                 Dim column As GridColumn
-                For Each column In ServiceRegistry.GetSlot03.ItemsGridView.Columns
+                For Each column In ServiceRegistry.GetSlot03.ItemsView.Columns
                     If ItemNames.Contains(column.FieldName) Then
                         column.Visible = True
                         column.Width = ItemsGridView.Columns(column.FieldName).Width
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class MainForm2
                         column.Visible = False
                     End If
                 Next
-                ServiceRegistry.GetSlot03.ItemsGridView.MakeRowVisible(ItemsGridView.FocusedRowHandle)
+                ServiceRegistry.GetSlot03.ItemsView.MakeRowVisible(ItemsGridView.FocusedRowHandle)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143022189) + ex.Message.ToString, 10000)

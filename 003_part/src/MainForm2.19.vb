@@ -208,8 +208,8 @@ Partial Public Class MainForm2
                 FilterEdit.Text = TranslationModule.Translate("BarkodReadingText" + BarkodOku.ToString + "BarkodReadingSpeedText")
                 DescriptionMemo.Visible = True
                 ModifiedLabel.Visible = True
-                SerialTimer.Interval = BarkodOku
-                SerialTimer.Enabled = True
+                RefreshTimer.Interval = BarkodOku
+                RefreshTimer.Enabled = True
                 Thumbnail.Visible = True
                 Thumbnail.ToolTip = FilterEdit.Text
                 ' A second setting gives the queue timer interval. At zero, codes are still
@@ -260,7 +260,7 @@ Partial Public Class MainForm2
         Try
             ' The timer is stopped while the port buffer is read so ticks do not overlap. Finally
             ' restarts it even after an error.
-            SerialTimer.Stop()
+            RefreshTimer.Stop()
             Thumbnail.Visible = False
             Dim values As String = SerialPort.ReadExisting
             FilterEdit.Text = String.Empty
@@ -282,7 +282,7 @@ Partial Public Class MainForm2
         Finally
             ModifiedLabel.Text = _BarkodList.Count.ToString
             UpdatePendingText()
-            SerialTimer.Start()
+            RefreshTimer.Start()
             Thumbnail.Visible = True
         End Try
     End Sub
@@ -324,11 +324,11 @@ Partial Public Class MainForm2
 
     Private Sub ToggleRefreshTimer(ByVal sender As Object, ByVal e As EventArgs)
         ' Pauses or resumes reading from the port. The icon shows the current state.
-        If SerialTimer.Enabled Then
-            SerialTimer.Enabled = False
+        If RefreshTimer.Enabled Then
+            RefreshTimer.Enabled = False
             Thumbnail.Image = ImageResources.GetBitmap0332()
         Else
-            SerialTimer.Enabled = True
+            RefreshTimer.Enabled = True
             Thumbnail.Image = ImageResources.GetBitmap223()
         End If
 
@@ -365,7 +365,7 @@ Partial Public Class MainForm2
     End Sub
 
     Private Async Function CheckConnectionAsync() As Task(Of Boolean)
-        Return Await RunChecksAsync(False)
+        Return Await ValidateItemsAsync(False)
     End Function
 
     Private Async Sub ApplySettings()
@@ -381,7 +381,7 @@ Partial Public Class MainForm2
                     ProcessingState.PrimaryRecord.ButtonId = CInt(SaveButton.Tag)
                     ProcessingState.PrimaryRecord.Amount = AmountE
                 End If
-                result = Await RunChecksAsync(True)
+                result = Await ValidateItemsAsync(True)
                 If Not result Then
                     XtraMessageBox.Show("The record could not be verified.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Exit Sub

@@ -30,7 +30,7 @@ Partial Public NotInheritable Class MainForm2
             _elapsed = Now.Subtract(_startTime)
             ReportContext.PrintJobRunner.TimingLog &= CallerVerifier.GetString2(-1143049815) & Math.Round(_elapsed.TotalSeconds, 3).ToString & CallerVerifier.GetString2(-1144108132)
 
-            If Not ValidateInput() Then
+            If Not ValidateBeforeSave() Then
                 Return False
             End If
 

@@ -44,7 +44,7 @@ Partial Public NotInheritable Class MainForm2
                     If SaveButton IsNot Nothing Then SaveButton.Enabled = False
 
 
-                    If Await SaveRecordAsync(isAutoSave) Then
+                    If Await ConfirmAndSaveAsync(isAutoSave) Then
 
                         LastRecordId = ProcessingState.PrimaryRecord.RecordId
                         LastRecordCode = ProcessingState.PrimaryRecord.RecordCode

@@ -688,7 +688,7 @@ Partial Public NotInheritable Class MainForm2
                 Catch
                 End Try
                 Try
-                    SetTitleText(settingsRoot.Element("ReferenceParam6").Value)
+                    TitleText = settingsRoot.Element("ReferenceParam6").Value
                 Catch
                 End Try
                 Try

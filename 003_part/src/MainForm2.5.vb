@@ -159,7 +159,7 @@ Partial Public NotInheritable Class MainForm2
             Dim rowHandle As Integer = ItemsGridView.FocusedRowHandle
             Dim txt As String = CStr(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, CallerVerifier.GetString2(-1144123753)))
 
-            If RemoveSelectedRows(ItemsGridView, _selectedKeys, _keyFieldName) = True Then
+            If DeleteSelectedItems(ItemsGridView, _selectedKeys, _keyFieldName) = True Then
 
                 Try
                     ' A pole display failure is swallowed here so it cannot undo or block the row
@@ -293,7 +293,7 @@ Partial Public NotInheritable Class MainForm2
             ItemsGrid.Select()
             ' Amounts are recalculated only after the new quantity is stored, so this must stay
             ' after SetRowCellValue.
-            UpdateRowAmounts(ItemsGridView.FocusedRowHandle, False)
+            ApplyQuantityPrice(ItemsGridView.FocusedRowHandle, False)
 
         Catch ex As Exception
         End Try

@@ -226,7 +226,7 @@ Partial Public NotInheritable Class MainForm2
                 TopSplit.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Panel2
             End If
             MainSplit.SplitterPosition = CountP
-            DropSplit.SplitterPosition = CountW
+            ListSplit.SplitterPosition = CountW
             SideSplit.SplitterPosition = CountJ
             DetailSplit.SplitterPosition = DetailSplitPosition
             BottomSplit.SplitterPosition = BottomSplitPosition
@@ -334,7 +334,7 @@ Partial Public NotInheritable Class MainForm2
         Finally
             ' In Finally, so ProcessButton is styled and wired to RunProcess even when setup fails
             ' partway.
-            ProcessingState.StyleButton(ProcessButton, ProcessFontSize, CountH, ProcessButtonHeight, AddressOf RunProcess, FlagI, ProcessStyle, ProcessGroup, ProcessTooltip, String.Empty, 7, String.Empty)
+            ProcessingState.StyleButton(ApplyButton, ProcessFontSize, CountH, ProcessButtonHeight, AddressOf RunProcess, FlagI, ProcessStyle, ProcessGroup, ProcessTooltip, String.Empty, 7, String.Empty)
         End Try
     End Sub
 

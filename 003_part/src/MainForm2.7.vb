@@ -456,7 +456,7 @@ Partial Public NotInheritable Class MainForm2
                     myXmlSettings.Element("OrderWidth").Value = MainSplit.SplitterPosition
                     myXmlSettings.Element("GroupProductHeight").Value = TopSplit.SplitterPosition
                     myXmlSettings.Element("GroupProductWidth").Value = DetailSplit.SplitterPosition
-                    myXmlSettings.Element("ProductHeight").Value = ProductSplit.SplitterPosition
+                    myXmlSettings.Element("ProductHeight").Value = RightSplit.SplitterPosition
                     myXmlSettings.Element("ItemWidth").Value = SideSplit.SplitterPosition
                     myXmlSettings.Element("GroupProductSelected").Value = BottomSplit.SplitterPosition
                     ' This stores the order panel's height, not a splitter position like the other

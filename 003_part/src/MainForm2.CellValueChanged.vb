@@ -463,7 +463,7 @@ Partial Public NotInheritable Class MainForm2
                     If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
                         intmtrid = CInt(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                     End If
-                    AmountC = itmDiscount(intmtrid)
+                    AmountC = GetRecordAmount(intmtrid)
                     If AmountC = 0 Then
                         curmassedit = True
                         ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1143016839)), 0.0)
@@ -487,7 +487,7 @@ Partial Public NotInheritable Class MainForm2
                     If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
                         intmtrid = CInt(ItemsGridView.GetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                     End If
-                    AmountC = itmDiscount(intmtrid)
+                    AmountC = GetRecordAmount(intmtrid)
                     If AmountC = 0 Then
                         curmassedit = True
                         ItemsGridView.SetRowCellValue(e.RowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)), 0.0)

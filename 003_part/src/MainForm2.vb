@@ -304,4 +304,98 @@ Partial Public NotInheritable Class MainForm2
 
     Dim TempA, TempB, TempC, TempD As String
 
+    ''' <summary>
+    ''' Settings, state and lookup tables that the pieces read and write under these names and no
+    ''' piece declares. They start at their type's default: zero, Nothing or False.
+    ''' </summary>
+    Private xFPA_KATH_minid, EditHeight, SearchEditWidth, TitleEditWidth, GroupByValue, WhereValue As Integer
+    Private WarrantyStatusColumn, WaitingCount, UserPasswordIndex, TotalSaleColumn, TotalRowIndex, TitleListHeight As Integer
+    Private TileTitleHeight, SyncDayCount, StartRegionIndex, StartRegionFallback, SrColumnIndex, SpecialColumnIndex As Integer
+    Private SoftwareNameColumn, ShopCountIndex, SenderNameIndex, SelectedItemIndex, SecondReferenceId, SdColumnIndex As Integer
+    Private SaleLevelColumn, RlColumnIndex, PurchaseColumn, ProductDiffTile, PriceColumnIndex, PpsColumnIndex As Integer
+    Private PfColumnIndex, PersianYearTitle, ParsedNumber, OrderColumn, OrderByValue, OrderByTotalCount As Integer
+    Private ObjectNameIndex, ListUnfixedHeight, ListScrollChangePercent, ListHeight, LayoutViewLoading, HavingValue As Integer
+    Private GeneralSettingMode, ExtraCountD, ExtraCountC, ExtraCountB, ExtraCountA, ExportSourceId, EnglishYearTitle As Integer
+    Private EndPeriodFactor, DifferenceColumnWidth, CustomerNameIndex, CpColumnIndex, CodeColumn As Integer
+    Private ClientNamePrintIndex, ChartDateTypeId, BreadcrumbTextWidthDelta, BreadcrumbLastItemWidthDelta As Integer
+    Private DefaultVatId, _menuMode, _listMode, TextLength, SelectedReportId, CurrentDocumentId, SelectedFilterId As Integer
+    Private CurrentUserId, SavedId, LastSavedId, LastRecordId, ReturnItemId, PriceListId, SelectedCategory As Integer
+    Private MenuButtonFontSize, MenuButtonStyle, AltButtonStyle, TitleButtonStyle, ListButtonWidth As Integer
+    Private ListButtonFontSize, ItemButtonWidth, PrintButtonWidth, PrintCopies, OpenMode As Integer
+    Private ReportImagePath, PriceSourceCaption, CurrentUserName, VisitPeriodColumn, VisitCountColumn As String
+    Private VisibleRowNumber, UserTypeOption, UserSaleDoneColumn, UserRfidName, TransferQuantityValue, TotalsValue As String
+    Private TileTitle, TileShowButton, TileMenuOrLookAndFeel, TileLookAndFeel, SumPdValue, SpecialHavingValue As String
+    Private SourceFileLink, SmsValue, SllrColumn, SaleListYearsValue, SaleListValue, RowTransitionsValue As String
+    Private RefreshAllValue, ListTitle, ListParam, ListLeft, ListItem, ListHeaderValue, LastListValue As String
+    Private ItemClickCommand, ItalicState, HardwareDescription, FirstColumnName, FbdnColumn, FarsiProductName As String
+    Private EmployeeOption, DefineLevelsValue, CustomerOption, CtNameColumn, Csi3Column, CountIndexAfterGroupTotal As String
+    Private ChartViewValue, ChartDateTypeValue, BriefCountUserColumn, BalanceYearValue, MenuImageKey, VariantTitle As String
+    Private VariantCode, ScannedCode, CaretPrefix, cNumeProgram, RoPrefix, colva_adult, col_varste_pedi, ddlt As String
+    Private SaleMode, DescriptionColumn, UserMobile, UserFullName, StoreFax, StoreAddress, ReceiptHeader As String
+    Private NumberFormat, HeaderText, CustomerEmail, CustomerAddress, CompanyAddress, CashierName, ListTooltip As String
+    Private ListImageKey, ListGroupName, ItemTooltip, ItemGroupName, PrintImageKey, PrintTooltip, PrintGroupName As String
+    Private LastRecordCode, ReportIds, ReportNames As String
+    Private TaxCategoryFlag, UseAllTables, UpdateCoi, ShowCsi, RowHover, ReportSalesType, ReportFound As Boolean
+    Private PrintBarcodeByQuantity, PriceForCustomer, IsSingleTime, IsPriceEnabled, IsOrdered, IsFixed As Boolean
+    Private IsFastInvoice, InputItemRowHeight, ImageNoBackground, ImageGeneratorActive, FullSizeZoom As Boolean
+    Private ExternalSyncEnabled, ExistsFlag, DynamicImage, AllowCommand, curmassedit, curdiscdel, curRq, curRas As Boolean
+    Private _selectionMode, _reportOptions, UseUnitFactor, ShowSummaryOnExit, SaveSqlToFile, AutoRefreshReport As Boolean
+    Private AutoOpenRow, UseAltCaption, IsCreditNote, CopyKeywords, WebSyncFlag, PrintOptions As Boolean
+    Private ItemTaxRate, PercentValue, SecondaryAmount As Decimal
+    Private CategoriesTable, TaxesTable, CurrenciesTable As DataTable
+    Private SqlScripts As New List(Of String)
+    Private MenuEntries As New List(Of String)
+    ''' <summary>
+    ''' The last buttons the menu builder added for the status and the list refresh.
+    ''' </summary>
+    Private StatusButton, RefreshListButton As DevExpress.XtraEditors.SimpleButton
+    ''' <summary>
+    ''' The user button and the campaign and customer captions the pieces fill in. No piece places
+    ''' them on the form, so they are created here and stay unplaced.
+    ''' </summary>
+    Private UserNameButton As New DevExpress.XtraEditors.SimpleButton
+    Private CampaignLabel, NEW_Cari As New DevExpress.XtraEditors.LabelControl
+
+    ''' <summary>
+    ''' Recomputes the receipt totals before the save statement is built. LoadTotals does that work.
+    ''' </summary>
+    Private Sub RefreshTotals(ByVal showTotals As Boolean)
+        LoadTotals()
+    End Sub
+
+    ''' <summary>
+    ''' Clears the grid filter before a report refresh rebuilds the columns.
+    ''' </summary>
+    Private Sub ResetFilters()
+        ItemsGridView.ActiveFilterString = String.Empty
+    End Sub
+
+    ''' <summary>
+    ''' The pieces call these steps, whose own code is not in the source: collecting the grid rows
+    ''' before the save statement, finishing a confirmed save, loading the saved receipt before a
+    ''' card payment, completing an entry once its balance is set, preparing a new record before its
+    ''' export, and the user menu's show and change buttons. They do nothing here, so those jobs stop
+    ''' at what the callers themselves do.
+    ''' </summary>
+    Private Sub CollectRows()
+    End Sub
+
+    Private Sub FinishSave(ByVal buttonId As Integer)
+    End Sub
+
+    Private Sub LoadReceipt(ByVal receiptId As Integer)
+    End Sub
+
+    Private Sub CompleteEntry(ByVal keepOpen As Boolean)
+    End Sub
+
+    Private Sub PrepareNewRecord()
+    End Sub
+
+    Private Sub ShowSettings(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ChangeSettings(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class

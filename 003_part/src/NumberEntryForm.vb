@@ -227,7 +227,7 @@ Public Class NumberEntryForm
 
                 ' Only modes below 8 fetch the grid; in the others _Grid stays Nothing.
                 If operationMode < 8 Then
-                    _Grid = ServiceRegistry.GetSlot33().GridView1
+                    _Grid = ServiceRegistry.GetSlot33().ItemsGridView
                     ServiceRegistry.GetSlot33().askn = False
                 End If
 
@@ -265,9 +265,9 @@ Public Class NumberEntryForm
 
                             ' CheckEdit1 picks asow over asov for the focused line.
                             If CheckEdit1.Checked Then
-                                ServiceRegistry.GetSlot33().asow(amount, _Grid.FocusedRowHandle)
+                                ServiceRegistry.GetSlot33().ApplyPriceWithTax(amount, _Grid.FocusedRowHandle)
                             Else
-                                ServiceRegistry.GetSlot33().asov(amount, _Grid.FocusedRowHandle)
+                                ServiceRegistry.GetSlot33().SetNetPrice(amount, _Grid.FocusedRowHandle)
                             End If
                         Case 5
 
@@ -309,7 +309,7 @@ Public Class NumberEntryForm
                     If operationMode < 8 Then
                         _Grid.ClearSelection()
                         _Grid.SelectRow(_Grid.FocusedRowHandle)
-                        ServiceRegistry.GetSlot33().GridControl1.Select()
+                        ServiceRegistry.GetSlot33().ItemsGrid.Select()
                     End If
                     ' Runs even after an error alert, so the dialog always closes once Submit
                     ' reaches this block.
@@ -345,7 +345,7 @@ Public Class NumberEntryForm
 
     Private Sub DistributeAmount(proportional As Boolean)
         Try
-            Dim _Grid_View As GridView = ServiceRegistry.GetSlot33().GridView1
+            Dim _Grid_View As GridView = ServiceRegistry.GetSlot33().ItemsGridView
             Dim i As Integer
             Dim newValue As Decimal
             Dim amount As Decimal = AppHelper.ParseDecimalWithSeparators(CStr(ProcessingState.Current.Amount))
@@ -355,7 +355,7 @@ Public Class NumberEntryForm
                 Exit Sub
             End If
             ' Repainting is held until every row is written; the Finally block calls EndUpdate.
-            ServiceRegistry.GetSlot33().GridControl1.BeginUpdate()
+            ServiceRegistry.GetSlot33().ItemsGrid.BeginUpdate()
             ' Data row handles run from 0 to DataRowCount - 1, and group rows have negative
             ' handles.
             For i = 0 To _Grid_View.DataRowCount - 1
@@ -370,17 +370,17 @@ Public Class NumberEntryForm
                         ' zero. For amount 100, OPERC_cant 3, Divisor 12 and 2 digits: 100 * 3 /
                         ' 12 = 25.00, and 2.345 becomes 2.35.
                         newValue = Math.Round(amount * AppHelper.ParseRoundedDecimal(_Grid_View.GetRowCellValue(i, _Grid_View.Columns("OPERC_cant")), 8) / ProcessingState.Current.Divisor, CInt(FormLauncher.RoundingDigits), MidpointRounding.AwayFromZero)
-                        ServiceRegistry.GetSlot33().asov(newValue, _Grid_View.FocusedRowHandle)
+                        ServiceRegistry.GetSlot33().SetNetPrice(newValue, _Grid_View.FocusedRowHandle)
                     Else
                         newValue = amount
-                        ServiceRegistry.GetSlot33().asow(newValue, _Grid_View.FocusedRowHandle)
+                        ServiceRegistry.GetSlot33().ApplyPriceWithTax(newValue, _Grid_View.FocusedRowHandle)
                     End If
                 End If
             Next i
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Eroare procesare:" + ex.Message.ToString, 10000)
         Finally
-            ServiceRegistry.GetSlot33().GridControl1.EndUpdate()
+            ServiceRegistry.GetSlot33().ItemsGrid.EndUpdate()
         End Try
 
     End Sub
@@ -434,7 +434,7 @@ Public Class NumberEntryForm
 
     Private Sub SimpleButton29_Click(sender As Object, e As EventArgs) Handles SimpleButton29.Click
         Try
-            ServiceRegistry.GetSlot33().arvr.omj()
+            ServiceRegistry.GetSlot33().ScaleDevice.SendRequest()
         Catch ex As Exception
 
         End Try
