@@ -190,7 +190,7 @@ Partial Public NotInheritable Class MainForm2
         Try
             ' A failed reading is ignored, so one bad update does not break later value-change
             ' events.
-            ScaleDevice.SetControlText(ScaleDevice.GetWeight(), ServiceRegistry.GetSlot89().WeightDisplay)
+            ScaleDevice.SetControlText(ScaleDevice.GetWeight(), ServiceRegistry.GetSlot89().TextEdit6)
         Catch
         End Try
     End Sub

@@ -7,8 +7,8 @@ Partial Public NotInheritable Class MainForm2
         Try
             ' CInt throws when the focused row has no value in NrIdHin. The empty Catch then makes
             ' the button do nothing, with no message.
-            Dim idh As Integer = CInt(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("NrIdHin")))
-            FormLauncher.OpenRepositoryLookUpGrid(Me, idh, ItemsGrid, String.Empty, Nothing, False, Nothing, ItemsView, Nothing, Nothing)
+            Dim idh As Integer = CInt(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
+            FormLauncher.OpenRepositoryLookUpGrid(Me, idh, ItemsGrid, String.Empty, Nothing, False, Nothing, ItemsGridView, Nothing, Nothing)
         Catch
         End Try
     End Sub
@@ -67,12 +67,12 @@ Partial Public NotInheritable Class MainForm2
                 Case 8 : If CStr(FormLauncher.CodeChars(7)) = "P" Then ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1144747015)), CallerVerifier.GetString2(-1143075320), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OpenDetailForm), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, TerminalId, MenuButtonStyle, Nothing)
                 Case 9 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1143075321)), CallerVerifier.GetString2(-1144099316), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf CloseForm), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, PrinterCodePage, MenuButtonStyle, Nothing)
                 Case 10 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1143074846)), CallerVerifier.GetString2(-1144033896), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OpenItems), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, StoreAddress, MenuButtonStyle, Nothing)
-                Case 11 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1144149968)), CallerVerifier.GetString2(-1144110061), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OnRecordEditorClick), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, CustomerTaxId, MenuButtonStyle, Nothing)
+                Case 11 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1144149968)), CallerVerifier.GetString2(-1144110061), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OpenRecordEditor), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, CustomerTaxId, MenuButtonStyle, Nothing)
                 Case 12 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1144853244)), CallerVerifier.GetString2(-1144033957), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OnExportClick), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, CustomerEmail, MenuButtonStyle, Nothing)
                 ' The caption is StringF itself, not translated. An empty StringF adds no button.
-                Case 13 : If StringF.Length > 0 Then ProcessingState.AddButton(_buttonPanel, StringF, CallerVerifier.GetString2(-1144033904), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OnNewWindowClick), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, CashierCode, MenuButtonStyle, Nothing)
+                Case 13 : If StringF.Length > 0 Then ProcessingState.AddButton(_buttonPanel, StringF, CallerVerifier.GetString2(-1144033904), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OpenNewWindow), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, CashierCode, MenuButtonStyle, Nothing)
                 ' The caption is StringG itself, not translated. An empty StringG adds no button.
-                Case 14 : If StringG.Length > 0 Then ProcessingState.AddButton(_buttonPanel, StringG, CallerVerifier.GetString2(-1144033397), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OnOpenSelectedClick), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, ReceiptNumber, MenuButtonStyle, Nothing)
+                Case 14 : If StringG.Length > 0 Then ProcessingState.AddButton(_buttonPanel, StringG, CallerVerifier.GetString2(-1144033397), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf OpenSelectedRecord), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, ReceiptNumber, MenuButtonStyle, Nothing)
                 Case 15 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1143074873)), CallerVerifier.GetString2(-1144186170), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf PrintFirstReport), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, DateFormat, MenuButtonStyle, Nothing)
                 Case 16 : ProcessingState.AddButton(_buttonPanel, TranslationModule.Translate(CallerVerifier.GetString2(-1143074910)), CallerVerifier.GetString2(-1143074931), MenuButtonWidth, MenuButtonHeight, MenuButtonFontSize, New EventHandler(AddressOf PrintSecondReport), AllowSubmit, MenuCaption, MenuImageKey, MenuTooltip, NumberFormat, MenuButtonStyle, Nothing)
                 ' VB And evaluates both sides, so both CodeSuffix and CodeFormat must be non-null
@@ -210,14 +210,14 @@ Partial Public NotInheritable Class MainForm2
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143073316)) Then
                     ' ToInt32Safe is used here, where OpenSelectedRecord uses CInt, which throws
                     ' when there is no usable focused value.
-                    Dim idh As Integer = AppHelper.ToInt32Safe(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("NrIdHin")))
+                    Dim idh As Integer = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
                     Dim M As New ItemSelectionForm2(ItemButtonWidth, CountR, CountS, FlagL, ItemImageKey, ItemTooltip, ItemGroupName, CStr(SelectedCategory), idh)
                     Me.AddOwnedForm(M)
                     M.Show()
                 End If
             Else
                 ' SelectedId is set before LoadItems so the reload uses the currently focused row.
-                ServiceRegistry.GetSlot34().SelectedId = AppHelper.ToInt32Safe(ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("NrIdHin")))
+                ServiceRegistry.GetSlot34().SelectedId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
                 ServiceRegistry.GetSlot34().LoadItems()
             End If
         Catch
