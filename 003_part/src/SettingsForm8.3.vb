@@ -16,7 +16,7 @@ Partial Public NotInheritable Class SettingsForm8
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144230953), AppHelper.GetLookUpValueOrNull(TimeZoneLookup, False), RegistryValueKind.[String])
             ' A Boolean written as DWord is stored as 1 for True and 0 for False. The same holds
             ' for the four flags further down.
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328789), GetStartupCheck().Checked, RegistryValueKind.[DWord])
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328789), EnableCheck2.Checked, RegistryValueKind.[DWord])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144325737), PathEdit2.Text, RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328366), PortEdit.Text, RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117404), PasswordEdit.Text, RegistryValueKind.[String])
@@ -48,14 +48,14 @@ Partial Public NotInheritable Class SettingsForm8
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142446373), HighlightColorEdit.Color.Name, RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142446804), ShadowColorEdit.Color.Name, RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117878), noteEdit.Text, RegistryValueKind.[String])
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118073), GetDetailEdit().Text, RegistryValueKind.[String])
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118030), GetFooterEdit().Text, RegistryValueKind.[String])
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118060), GetCaptionEdit().Text, RegistryValueKind.[String])
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118073), phoneEdit.Text, RegistryValueKind.[String])
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118030), emailEdit.Text, RegistryValueKind.[String])
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118060), UserEdit2.Text, RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144114882), AppHelper.GetLookUpValueOrNull(SummaryLookup, False), RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144114928), SummaryEdit.Text, RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142445992), AppHelper.GetLookUpValueOrNull(ThemeLookup2, False), RegistryValueKind.[String])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142089158), EnableCheck.Checked, RegistryValueKind.[DWord])
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142088936), GetVisibleCheck().Checked, RegistryValueKind.[DWord])
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142088936), SilentCheck.Checked, RegistryValueKind.[DWord])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142088815), FlagCheck.Checked, RegistryValueKind.[DWord])
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144897598), autoCheck.Checked, RegistryValueKind.[DWord])
             ' The spin value is stored as String, not DWord, so a reader gets text such as "5" and
