@@ -125,7 +125,7 @@ Partial Public Class BatchSaveForm
             For i As Integer = 0 To GridDataView.DataRowCount - 1
                 _currentFile = "511e5d134c0b2315685e25374c26341d58152a2f49700322233b1c355e375a543e1a3f1d73" & GridDataView.GetRowCellValue(i, GridDataView.Columns("1b1c032e1035573b5560")) & "020b101a451249" & _launchArgument & "072a704407072a3552450728411500210359041636232b1b02264c1d58223e595a2f101a4253264d1309122d366c175d1e445216512d270b040a2f1a3f590d345012074a0956595a401f1b4803170a2f2d436b0a2d07254c7512210300105c4a261a35334d0c1259595b070712184e56281e301b59013308"
                 Dim str As String = DataAccess2.ConcatenateColumn(_currentFile, "120328220a053551044d60463c043f20285046020b482c504a5f00", False)
-                ResultRows.Add(str)
+                _resultRows.Add(str)
             Next
         Catch ex As Exception
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class BatchSaveForm
                 SQLcomm.Transaction = Trs
 
                 _savedIds.Clear()
-                _savedIdsText = String.Empty
+                _savedIdText = String.Empty
 
                 Try
                     LoadProgress.Properties.Step = 1
@@ -64,17 +64,17 @@ Partial Public NotInheritable Class BatchSaveForm
 
                     _currentFile = CallerVerifier.GetString2(-1144355073) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                     SQLcomm.CommandText = _currentFile
-                    _accountId = CInt(SQLcomm.ExecuteScalar)
-                    If _accountId = 0 Then _accountId = CInt(TypeLookUp2.EditValue)
-                    _currentFile = CallerVerifier.GetString2(-1144355187) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                    _customerId = CInt(SQLcomm.ExecuteScalar)
+                    If _customerId = 0 Then _customerId = CInt(TypeLookUp2.EditValue)
+                    _currentFile = CallerVerifier.GetString2(-1144355187) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                     SQLcomm.CommandText = _currentFile
-                    _accountCode = CStr(SQLcomm.ExecuteScalar)
-                    _currentFile = CallerVerifier.GetString2(-1144511328) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                    _customerPrefix = CStr(SQLcomm.ExecuteScalar)
+                    _currentFile = CallerVerifier.GetString2(-1144511328) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                     SQLcomm.CommandText = _currentFile
-                    _autoNumber = CBool(SQLcomm.ExecuteScalar)
-                    _currentFile = CallerVerifier.GetString2(-1144355303) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                    _useSequence = CBool(SQLcomm.ExecuteScalar)
+                    _currentFile = CallerVerifier.GetString2(-1144355303) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                     SQLcomm.CommandText = _currentFile
-                    _useFlag = CBool(SQLcomm.ExecuteScalar)
+                    _useExport = CBool(SQLcomm.ExecuteScalar)
 
                     For ssa = 0 To GridDataView.DataRowCount - 1
                         LoadProgress.PerformStep()
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class BatchSaveForm
                         FilterTextEdit.EditValue = ssa + 1
                         FilterTextEdit.Refresh()
                         If GridDataView.GetRowCellValue(ssa, GridDataView.Columns(CallerVerifier.GetString2(-1144258481))) = True Then
-                            Dim faturaSıra As String = ResultRows(ssa)
+                            Dim faturaSıra As String = _resultRows(ssa)
                             _fileNames = faturaSıra.ToString.Split(",")
                             code = CInt(GridDataView.GetRowCellValue(ssa, GridDataView.Columns(CallerVerifier.GetString2(-1144216835))))
                             _currentFile = CallerVerifier.GetString2(-1144832159) & code.ToString & CallerVerifier.GetString2(-1144253922)
@@ -93,13 +93,13 @@ Partial Public NotInheritable Class BatchSaveForm
                                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143812923)), GridDataView.GetRowCellValue(ssa, GridDataView.Columns(CallerVerifier.GetString2(-1144046671)))), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 Return False
                             End If
-                            If _autoNumber Then
-                                _currentFile = CallerVerifier.GetString2(-1144354656) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                            If _useSequence Then
+                                _currentFile = CallerVerifier.GetString2(-1144354656) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                                 SQLcomm.CommandText = _currentFile
                                 Id = CInt(SQLcomm.ExecuteScalar)
                                 Id += 1
                             Else
-                                _accountCode = String.Empty
+                                _customerPrefix = String.Empty
                                 Id = 0
                             End If
 
@@ -107,14 +107,14 @@ Partial Public NotInheritable Class BatchSaveForm
                             SQLcomm.CommandText = _currentFile
                             G_Dep = CInt(SQLcomm.ExecuteScalar)
                             If GridHelper.ValidateLookUpEdit(TypeLookUp, String.Empty, False, False) Then
-                                _targetCode = TypeLookUp.EditValue.ToString
+                                _unitValue = TypeLookUp.EditValue.ToString
                             Else
                                 _currentFile = CallerVerifier.GetString2(-1143800350) & code.ToString & CallerVerifier.GetString2(-1144100262)
                                 SQLcomm.CommandText = _currentFile
-                                _targetCode = CStr(SQLcomm.ExecuteScalar)
-                                If _targetCode = 0 Then _targetCode = CallerVerifier.GetString2(-1144224437)
+                                _unitValue = CStr(SQLcomm.ExecuteScalar)
+                                If _unitValue = 0 Then _unitValue = CallerVerifier.GetString2(-1144224437)
                             End If
-                            _currentFile = CallerVerifier.GetString2(-1143813024) & code.ToString & CallerVerifier.GetString2(-1144066343) & Uid.ToString & CallerVerifier.GetString2(-1144120393) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_accountCode) & CallerVerifier.GetString2(-1144016215) & IIf(Id = 0, CallerVerifier.GetString2(-1144224437), Id.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(DateEditor.Text)) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(TimeEditor.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(firstLookupValue) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondLookupValue) & CallerVerifier.GetString2(-1144016215) & IIf(G_Dep = 0, CallerVerifier.GetString2(-1144224437), G_Dep.ToString) & CallerVerifier.GetString2(-1144118488) & CallerVerifier.GetString2(-1144066343) & TargetLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & _targetCode & CallerVerifier.GetString2(-1144118488) & CallerVerifier.GetString2(-1143114543)
+                            _currentFile = CallerVerifier.GetString2(-1143813024) & code.ToString & CallerVerifier.GetString2(-1144066343) & Uid.ToString & CallerVerifier.GetString2(-1144120393) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_customerPrefix) & CallerVerifier.GetString2(-1144016215) & IIf(Id = 0, CallerVerifier.GetString2(-1144224437), Id.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(DateEditor.Text)) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(TimeEditor.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(firstLookupValue) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondLookupValue) & CallerVerifier.GetString2(-1144016215) & IIf(G_Dep = 0, CallerVerifier.GetString2(-1144224437), G_Dep.ToString) & CallerVerifier.GetString2(-1144118488) & CallerVerifier.GetString2(-1144066343) & TargetLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & _unitValue & CallerVerifier.GetString2(-1144118488) & CallerVerifier.GetString2(-1143114543)
                             SQLcomm.CommandText = _currentFile
                             SQLcomm.ExecuteNonQuery()
                             SQLcomm.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -162,22 +162,22 @@ Partial Public NotInheritable Class BatchSaveForm
                                             _lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(grandTotal))
                                             _lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(rowSTK(CallerVerifier.GetString2(-1144123361))))
                                             _lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(discountAmount))
-                                            _lineSql += CallerVerifier.GetString2(-1144066343) & IIf(_useFlag, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144150650)
+                                            _lineSql += CallerVerifier.GetString2(-1144066343) & IIf(_useExport, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144150650)
                                             SQLcomm.CommandText = _lineSql
                                             SQLcomm.ExecuteNonQuery()
                                         Next
                                     End If
                                 Else
                                     If ActiveCheck.Checked Then
-                                        _currentFile = CallerVerifier.GetString2(-1143812319) & _newId.ToString & CallerVerifier.GetString2(-1143811646) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1143811357) & IIf(_useFlag, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143811409) & CallerVerifier.GetString2(-1143811496) & CallerVerifier.GetString2(-1143811135) & CallerVerifier.GetString2(-1143811232) & CallerVerifier.GetString2(-1143810858) & faturaSıra & CallerVerifier.GetString2(-1143810943) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
+                                        _currentFile = CallerVerifier.GetString2(-1143812319) & _newId.ToString & CallerVerifier.GetString2(-1143811646) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1143811357) & IIf(_useExport, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143811409) & CallerVerifier.GetString2(-1143811496) & CallerVerifier.GetString2(-1143811135) & CallerVerifier.GetString2(-1143811232) & CallerVerifier.GetString2(-1143810858) & faturaSıra & CallerVerifier.GetString2(-1143810943) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                                     Else
-                                        _currentFile = CallerVerifier.GetString2(-1143812319) & _newId.ToString & CallerVerifier.GetString2(-1143810945) & IIf(_useFlag, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143814713) & CallerVerifier.GetString2(-1143810640) & faturaSıra & CallerVerifier.GetString2(-1143810943) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
+                                        _currentFile = CallerVerifier.GetString2(-1143812319) & _newId.ToString & CallerVerifier.GetString2(-1143810945) & IIf(_useExport, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143814713) & CallerVerifier.GetString2(-1143810640) & faturaSıra & CallerVerifier.GetString2(-1143810943) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                                     End If
                                     SQLcomm.CommandText = _currentFile
                                     SQLcomm.ExecuteNonQuery()
                                 End If
-                                If _autoNumber Then
-                                    _currentFile = CallerVerifier.GetString2(-1144354519) & CStr(Id) & CallerVerifier.GetString2(-1144354543) & _accountId.ToString & CallerVerifier.GetString2(-1144354075) & CStr(Id) & CallerVerifier.GetString2(-1144354057)
+                                If _useSequence Then
+                                    _currentFile = CallerVerifier.GetString2(-1144354519) & CStr(Id) & CallerVerifier.GetString2(-1144354543) & _customerId.ToString & CallerVerifier.GetString2(-1144354075) & CStr(Id) & CallerVerifier.GetString2(-1144354057)
                                     SQLcomm.CommandText = _currentFile
                                     SQLcomm.ExecuteNonQuery()
                                 End If
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class BatchSaveForm
                                 _currentFile = CallerVerifier.GetString2(-1143810427) & _newId.ToString & CallerVerifier.GetString2(-1143810469) & faturaSıra & CallerVerifier.GetString2(-1144051193)
                                 SQLcomm.CommandText = _currentFile
                                 SQLcomm.ExecuteNonQuery()
-                                _currentFile = CallerVerifier.GetString2(-1144350035) & IIf(_useFlag, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144350056) & _newId.ToString & CallerVerifier.GetString2(-1144100262)
+                                _currentFile = CallerVerifier.GetString2(-1144350035) & IIf(_useExport, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144350056) & _newId.ToString & CallerVerifier.GetString2(-1144100262)
                                 SQLcomm.CommandText = _currentFile
                                 SQLcomm.ExecuteNonQuery()
                                 _currentFile = CallerVerifier.GetString2(-1143810524) & faturaSıra.ToString & CallerVerifier.GetString2(-1144051193)
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class BatchSaveForm
                     Try
                         If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143814314)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                             Trs.Commit()
-                            _savedIdsText = GridHelper.JoinIntegerList(_savedIds, CallerVerifier.GetString2(-1144066343), True)
+                            _savedIdText = GridHelper.JoinIntegerList(_savedIds, CallerVerifier.GetString2(-1144066343), True)
                             ClearButton.Enabled = True
                             SaveButton.Enabled = False
                             Return True
@@ -270,7 +270,7 @@ Partial Public NotInheritable Class BatchSaveForm
             SQLOLDcomm.Transaction = OleTrs
 
             _savedIds.Clear()
-            _savedIdsText = String.Empty
+            _savedIdText = String.Empty
 
             Try
                 LoadProgress.Properties.Step = 1
@@ -283,17 +283,17 @@ Partial Public NotInheritable Class BatchSaveForm
 
                 _currentFile = CallerVerifier.GetString2(-1144349925) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 SQLOLDcomm.CommandText = _currentFile
-                _accountId = CInt(SQLOLDcomm.ExecuteScalar)
-                If _accountId = 0 Then _accountId = CInt(TypeLookUp2.EditValue)
-                _currentFile = CallerVerifier.GetString2(-1144349518) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                _customerId = CInt(SQLOLDcomm.ExecuteScalar)
+                If _customerId = 0 Then _customerId = CInt(TypeLookUp2.EditValue)
+                _currentFile = CallerVerifier.GetString2(-1144349518) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                 SQLOLDcomm.CommandText = _currentFile
-                _accountCode = CStr(SQLOLDcomm.ExecuteScalar)
-                _currentFile = CallerVerifier.GetString2(-1144511328) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                _customerPrefix = CStr(SQLOLDcomm.ExecuteScalar)
+                _currentFile = CallerVerifier.GetString2(-1144511328) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                 SQLOLDcomm.CommandText = _currentFile
-                _autoNumber = CBool(SQLOLDcomm.ExecuteScalar)
-                _currentFile = CallerVerifier.GetString2(-1144355303) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                _useSequence = CBool(SQLOLDcomm.ExecuteScalar)
+                _currentFile = CallerVerifier.GetString2(-1144355303) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                 SQLOLDcomm.CommandText = _currentFile
-                _useFlag = CBool(SQLOLDcomm.ExecuteScalar)
+                _useExport = CBool(SQLOLDcomm.ExecuteScalar)
 
                 For rowIndex = 0 To GridDataView.DataRowCount - 1
                     LoadProgress.PerformStep()
@@ -301,7 +301,7 @@ Partial Public NotInheritable Class BatchSaveForm
                     FilterTextEdit.EditValue = rowIndex + 1
                     FilterTextEdit.Refresh()
                     If GridDataView.GetRowCellValue(rowIndex, GridDataView.Columns(CallerVerifier.GetString2(-1144258481))) = True Then
-                        Dim faturaSıra As String = ResultRows(rowIndex)
+                        Dim faturaSıra As String = _resultRows(rowIndex)
                         _fileNames = faturaSıra.ToString.Split(",")
                         code = CInt(GridDataView.GetRowCellValue(rowIndex, GridDataView.Columns(CallerVerifier.GetString2(-1144216835))))
                         _currentFile = CallerVerifier.GetString2(-1144832159) & code.ToString & CallerVerifier.GetString2(-1144253922)
@@ -312,13 +312,13 @@ Partial Public NotInheritable Class BatchSaveForm
                             XtraMessageBox.Show(CStr(CallerVerifier.GetString2(-1143431444) & GridDataView.GetRowCellValue(rowIndex, GridDataView.Columns(CallerVerifier.GetString2(-1144046671))) & CallerVerifier.GetString2(-1143810289)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Return False
                         End If
-                        If _autoNumber Then
-                            _currentFile = CallerVerifier.GetString2(-1144511385) & _accountId.ToString & CallerVerifier.GetString2(-1144100262)
+                        If _useSequence Then
+                            _currentFile = CallerVerifier.GetString2(-1144511385) & _customerId.ToString & CallerVerifier.GetString2(-1144100262)
                             SQLOLDcomm.CommandText = _currentFile
                             Id = CInt(SQLOLDcomm.ExecuteScalar)
                             Id += 1
                         Else
-                            _accountCode = String.Empty
+                            _customerPrefix = String.Empty
                             Id = 0
                         End If
 
@@ -327,15 +327,15 @@ Partial Public NotInheritable Class BatchSaveForm
                         G_Dep = CInt(SQLOLDcomm.ExecuteScalar)
 
                         If GridHelper.ValidateLookUpEdit(TypeLookUp, String.Empty, False, False) Then
-                            _targetCode = TypeLookUp.EditValue.ToString
+                            _unitValue = TypeLookUp.EditValue.ToString
                         Else
                             _currentFile = CallerVerifier.GetString2(-1143809926) & code.ToString & CallerVerifier.GetString2(-1144100262)
                             SQLOLDcomm.CommandText = _currentFile
-                            _targetCode = CStr(SQLOLDcomm.ExecuteScalar)
-                            If _targetCode = 0 Then _targetCode = CallerVerifier.GetString2(-1144224437)
+                            _unitValue = CStr(SQLOLDcomm.ExecuteScalar)
+                            If _unitValue = 0 Then _unitValue = CallerVerifier.GetString2(-1144224437)
                         End If
 
-                        _currentFile = CallerVerifier.GetString2(-1143813024) & code.ToString & CallerVerifier.GetString2(-1144066343) & Uid.ToString & CallerVerifier.GetString2(-1144120393) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_accountCode) & CallerVerifier.GetString2(-1144016215) & IIf(Id = 0, CallerVerifier.GetString2(-1144224437), Id.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(DateEditor.Text)) & CallerVerifier.GetString2(-1144349246) & AppHelper.EscapeQuotes(TimeEditor.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(firstLookupValue) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondLookupValue) & CallerVerifier.GetString2(-1144016215) & IIf(G_Dep = 0, CallerVerifier.GetString2(-1144224437), G_Dep.ToString) & CallerVerifier.GetString2(-1144066343) & TargetLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & _targetCode & CallerVerifier.GetString2(-1144118488) & CallerVerifier.GetString2(-1143114543)
+                        _currentFile = CallerVerifier.GetString2(-1143813024) & code.ToString & CallerVerifier.GetString2(-1144066343) & Uid.ToString & CallerVerifier.GetString2(-1144120393) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_customerPrefix) & CallerVerifier.GetString2(-1144016215) & IIf(Id = 0, CallerVerifier.GetString2(-1144224437), Id.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.EscapeQuotes(AppHelper.SwapDayMonthFormat(DateEditor.Text)) & CallerVerifier.GetString2(-1144349246) & AppHelper.EscapeQuotes(TimeEditor.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(firstLookupValue) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(secondLookupValue) & CallerVerifier.GetString2(-1144016215) & IIf(G_Dep = 0, CallerVerifier.GetString2(-1144224437), G_Dep.ToString) & CallerVerifier.GetString2(-1144066343) & TargetLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & _unitValue & CallerVerifier.GetString2(-1144118488) & CallerVerifier.GetString2(-1143114543)
                         SQLOLDcomm.CommandText = _currentFile
                         SQLOLDcomm.ExecuteNonQuery()
                         SQLOLDcomm.CommandText = CallerVerifier.GetString2(-1144349263)
@@ -375,7 +375,7 @@ Partial Public NotInheritable Class BatchSaveForm
                                         _lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(grandTotal))
                                         _lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(OleReader(CallerVerifier.GetString2(-1144123361))))
                                         _lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(discountAmount))
-                                        _lineSql += CallerVerifier.GetString2(-1144066343) & IIf(_useFlag, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144150650)
+                                        _lineSql += CallerVerifier.GetString2(-1144066343) & IIf(_useExport, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144150650)
                                         SQLOLDcomm.CommandText = _lineSql
                                         SQLOLDcomm.ExecuteNonQuery()
                                     End While
@@ -383,15 +383,15 @@ Partial Public NotInheritable Class BatchSaveForm
                                 OleReader.Close()
                             Else
                                 If ActiveCheck.Checked Then
-                                    _currentFile = CallerVerifier.GetString2(-1143812319) & _newId.ToString & CallerVerifier.GetString2(-1143811646) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1143811357) & IIf(_useFlag, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143811409) & CallerVerifier.GetString2(-1143811496) & CallerVerifier.GetString2(-1143811135) & CallerVerifier.GetString2(-1143811232) & CallerVerifier.GetString2(-1143810858) & faturaSıra & CallerVerifier.GetString2(-1143810943) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
+                                    _currentFile = CallerVerifier.GetString2(-1143812319) & _newId.ToString & CallerVerifier.GetString2(-1143811646) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1143811357) & IIf(_useExport, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143811409) & CallerVerifier.GetString2(-1143811496) & CallerVerifier.GetString2(-1143811135) & CallerVerifier.GetString2(-1143811232) & CallerVerifier.GetString2(-1143810858) & faturaSıra & CallerVerifier.GetString2(-1143810943) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
                                 Else
-                                    _currentFile = CallerVerifier.GetString2(-1143809646) & _newId.ToString & CallerVerifier.GetString2(-1143810945) & IIf(_useFlag, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143814713) & CallerVerifier.GetString2(-1143810640) & faturaSıra & CallerVerifier.GetString2(-1143809485)
+                                    _currentFile = CallerVerifier.GetString2(-1143809646) & _newId.ToString & CallerVerifier.GetString2(-1143810945) & IIf(_useExport, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143814713) & CallerVerifier.GetString2(-1143810640) & faturaSıra & CallerVerifier.GetString2(-1143809485)
                                 End If
                                 SQLOLDcomm.CommandText = _currentFile
                                 SQLOLDcomm.ExecuteNonQuery()
                             End If
-                            If _autoNumber Then
-                                _currentFile = CallerVerifier.GetString2(-1144354519) & CStr(Id) & CallerVerifier.GetString2(-1144354543) & _accountId.ToString & CallerVerifier.GetString2(-1144354075) & CStr(Id) & CallerVerifier.GetString2(-1144354057)
+                            If _useSequence Then
+                                _currentFile = CallerVerifier.GetString2(-1144354519) & CStr(Id) & CallerVerifier.GetString2(-1144354543) & _customerId.ToString & CallerVerifier.GetString2(-1144354075) & CStr(Id) & CallerVerifier.GetString2(-1144354057)
                                 SQLOLDcomm.CommandText = _currentFile
                                 SQLOLDcomm.ExecuteNonQuery()
                             End If
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class BatchSaveForm
                             _currentFile = CallerVerifier.GetString2(-1143810427) & _newId.ToString & CallerVerifier.GetString2(-1143810469) & faturaSıra & CallerVerifier.GetString2(-1144051193)
                             SQLOLDcomm.CommandText = _currentFile
                             SQLOLDcomm.ExecuteNonQuery()
-                            _currentFile = CallerVerifier.GetString2(-1144350035) & IIf(_useFlag, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144350056) & _newId.ToString & CallerVerifier.GetString2(-1144100262)
+                            _currentFile = CallerVerifier.GetString2(-1144350035) & IIf(_useExport, CallerVerifier.GetString2(-1144004860), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144350056) & _newId.ToString & CallerVerifier.GetString2(-1144100262)
                             SQLOLDcomm.CommandText = _currentFile
                             SQLOLDcomm.ExecuteNonQuery()
                             For partIndex = 0 To _fileNames.Length - 1
@@ -455,7 +455,7 @@ Partial Public NotInheritable Class BatchSaveForm
                 Try
                     If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143814314)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                         OleTrs.Commit()
-                        _savedIdsText = GridHelper.JoinIntegerList(_savedIds, CallerVerifier.GetString2(-1144066343), True)
+                        _savedIdText = GridHelper.JoinIntegerList(_savedIds, CallerVerifier.GetString2(-1144066343), True)
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False) = 1 Then
                             _currentFile = CallerVerifier.GetString2(-1143406055) & TypeLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                             pendingCount = DataAccess2.ExecuteScalarInt(_currentFile)

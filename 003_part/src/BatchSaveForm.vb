@@ -38,6 +38,19 @@ Partial Public NotInheritable Class BatchSaveForm
     Private _draggedRows As New List(Of Integer)
     Private _dragSourceGrid As String = String.Empty
     Private _resultRows As New List(Of String)
+    ''' <summary>
+    ''' The working values of one save or posting run (SaveBatch, PostRows): the ids saved so far and
+    ''' the settings read for the customer before the rows are written.
+    ''' </summary>
+    Private _newId As Integer
+    Private _savedIds As New List(Of Integer)
+    Private _savedIdText As String
+    Private _customerId As Integer
+    Private _customerPrefix As String
+    Private _useSequence As Boolean
+    Private _useExport As Boolean
+    Private _unitValue As String
+    Private _lineSql As String
 
 #End Region
 

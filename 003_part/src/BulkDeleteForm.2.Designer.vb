@@ -69,4 +69,27 @@ Partial Public NotInheritable Class BulkDeleteForm
     Friend WithEvents NextButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PageLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents PageButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SourceLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ContactLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ListLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents VendorLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GroupLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ProviderLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ResponsibleLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents MonthLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents xLgn As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents xTyp As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents xTin As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CpvText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DescriptionText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SchemeText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SchemeVersionText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SellerIdText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CountryText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InputEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cb9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cb10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cbTxt As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RecordLookUp As DevExpress.XtraEditors.LookUpEdit
 End Class

@@ -1905,6 +1905,34 @@ Partial Class BulkDeleteForm
         CType(Me.TemplateLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.SourceLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ContactLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ListLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.VendorLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GroupLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ProviderLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ResponsibleLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.MonthLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.xLgn = New DevExpress.XtraEditors.TextEdit()
+        Me.xTyp = New DevExpress.XtraEditors.TextEdit()
+        Me.xTin = New DevExpress.XtraEditors.TextEdit()
+        Me.CpvText = New DevExpress.XtraEditors.TextEdit()
+        Me.DescriptionText = New DevExpress.XtraEditors.TextEdit()
+        Me.SchemeText = New DevExpress.XtraEditors.TextEdit()
+        Me.SchemeVersionText = New DevExpress.XtraEditors.TextEdit()
+        Me.SellerIdText = New DevExpress.XtraEditors.TextEdit()
+        Me.CountryText = New DevExpress.XtraEditors.TextEdit()
+        Me.InputEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.cb9 = New DevExpress.XtraEditors.CheckEdit()
+        Me.cb10 = New DevExpress.XtraEditors.CheckEdit()
+        Me.cbTxt = New DevExpress.XtraEditors.CheckEdit()
+        Me.RecordLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Controls.Add(DockedPanel(Me.SourceLookup, Me.ContactLookup, Me.ListLookup, Me.VendorLookup, Me.GroupLookup, Me.ProviderLookup, Me.OptionLookup,
+            Me.ResponsibleLookup, Me.MonthLookup, Me.xLgn, Me.xTyp, Me.xTin, Me.CpvText, Me.DescriptionText, Me.SchemeText, Me.SchemeVersionText,
+            Me.SellerIdText, Me.CountryText, Me.InputEdit, Me.cb9, Me.cb10, Me.cbTxt, Me.RecordLookUp))
     End Sub
 
 End Class

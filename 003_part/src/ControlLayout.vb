@@ -18,6 +18,16 @@ Friend Module ControlLayout
     End Function
 
     ''' <summary>
+    ''' A panel along the bottom of the form that holds the controls one after the other.
+    ''' </summary>
+    Friend Function DockedPanel(ByVal ParamArray items() As Control) As Control
+        Dim panel As New DevExpress.XtraEditors.PanelControl()
+        panel.Dock = DockStyle.Bottom
+        panel.Height = 160
+        Return PlaceControls(panel, items)
+    End Function
+
+    ''' <summary>
     ''' A group box sized for a few rows of the controls. The group is created here unless the form
     ''' declares it.
     ''' </summary>
