@@ -94,7 +94,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
                 ThirdTextBox.EditValue = FirstTextBox.EditValue - FourthTextBox.EditValue
                 SixthTextBox.EditValue = EighthTextBox.EditValue - FifthTextBox.EditValue
 
-                EleventhTextBox.EditValue = DataAccess.CalculatePercentage(SixteenthTextBox.EditValue, FirstTextBox.EditValue)
+                EleventhTextBox.EditValue = DataAccess.CalculatePercentage(SecondTextBox.EditValue, FirstTextBox.EditValue)
                 TenthTextBox.EditValue = DataAccess.CalculatePercentage(ThirdTextBox.EditValue, FirstTextBox.EditValue)
                 NinthTextBox.EditValue = DataAccess.CalculatePercentage(FourthTextBox.EditValue, FirstTextBox.EditValue)
 
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
                 ' counterpart. The box is shaded right after its value is set.
                 FifteenthTextBox.EditValue = DataAccess.CalculatePercentChange(FirstTextBox.EditValue, EighthTextBox.EditValue)
                 GridHelper.ShadeTextEditByValue(FifteenthTextBox)
-                FourteenthTextBox.EditValue = DataAccess.CalculatePercentChange(SixteenthTextBox.EditValue, SeventhTextBox.EditValue)
+                FourteenthTextBox.EditValue = DataAccess.CalculatePercentChange(SecondTextBox.EditValue, SeventhTextBox.EditValue)
                 GridHelper.ShadeTextEditByValue(FourteenthTextBox)
 
                 ThirteenthTextBox.EditValue = DataAccess.CalculatePercentChange(ThirdTextBox.EditValue, SixthTextBox.EditValue)
@@ -175,45 +175,45 @@ Partial Public NotInheritable Class BalanceComparisonForm
         Try
             If StatusLookUp.EditValue = 1 Then
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
 
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), PrimaryLookUp.Text)
 
-                reslt = LoadMergedRows(_firstCaption, _endFilter)
+                reslt = LoadMergedRows(_startFilter, _endFilter)
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString)
 
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), (CInt(PrimaryLookUp.Text) - 1).ToString)
 
-                reslt2 = LoadMergedRows(_firstCaption, _endFilter)
+                reslt2 = LoadMergedRows(_startFilter, _endFilter)
 
             ElseIf StatusLookUp.EditValue = 2 Then
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
 
                 ' The day count is worked out for each year on its own, so a leap-year February
                 ' and the February before it end on different days.
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.EditValue)), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
 
-                reslt = LoadMergedRows(_firstCaption, _endFilter)
+                reslt = LoadMergedRows(_startFilter, _endFilter)
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString)
 
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.Text) - 1), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString)
 
-                reslt2 = LoadMergedRows(_firstCaption, _endFilter)
+                reslt2 = LoadMergedRows(_startFilter, _endFilter)
 
             Else
 
-                _firstCaption = EndDate.Text
+                _startFilter = EndDate.Text
                 _endFilter = StartDate.Text
 
-                reslt = LoadMergedRows(_firstCaption, _endFilter)
+                reslt = LoadMergedRows(_startFilter, _endFilter)
 
-                _firstCaption = ShiftDateBackOneYear(_firstCaption)
+                _startFilter = ShiftDateBackOneYear(_startFilter)
                 _endFilter = ShiftDateBackOneYear(_endFilter)
 
-                reslt2 = LoadMergedRows(_firstCaption, _endFilter)
+                reslt2 = LoadMergedRows(_startFilter, _endFilter)
 
             End If
 
@@ -355,38 +355,38 @@ Partial Public NotInheritable Class BalanceComparisonForm
         Try
             If StatusLookUp.EditValue = 1 Then
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), PrimaryLookUp.Text)
 
-                cfopData1 = LoadAverageRows(_firstCaption, _endFilter)
+                cfopData1 = LoadAverageRows(_startFilter, _endFilter)
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), (CInt(PrimaryLookUp.Text) - 1).ToString)
 
-                cfopData2 = LoadAverageRows(_firstCaption, _endFilter)
+                cfopData2 = LoadAverageRows(_startFilter, _endFilter)
 
             ElseIf StatusLookUp.EditValue = 2 Then
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.EditValue)), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
 
-                cfopData1 = LoadAverageRows(_firstCaption, _endFilter)
+                cfopData1 = LoadAverageRows(_startFilter, _endFilter)
 
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.Text) - 1), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString)
 
-                cfopData2 = LoadAverageRows(_firstCaption, _endFilter)
+                cfopData2 = LoadAverageRows(_startFilter, _endFilter)
             Else
 
-                _firstCaption = EndDate.Text
+                _startFilter = EndDate.Text
                 _endFilter = StartDate.Text
 
-                cfopData1 = LoadAverageRows(_firstCaption, _endFilter)
+                cfopData1 = LoadAverageRows(_startFilter, _endFilter)
 
-                _firstCaption = ShiftDateBackOneYear(_firstCaption)
+                _startFilter = ShiftDateBackOneYear(_startFilter)
                 _endFilter = ShiftDateBackOneYear(_endFilter)
 
-                cfopData2 = LoadAverageRows(_firstCaption, _endFilter)
+                cfopData2 = LoadAverageRows(_startFilter, _endFilter)
             End If
 
             DataAccess.AddDecimalColumn(cfopData1, CallerVerifier.GetString2(-1142969046), True, String.Empty, Decimal.Zero, 4)

@@ -67,30 +67,30 @@ Partial Public NotInheritable Class BalanceComparisonForm
             ' value uses the StartDate and EndDate editors. Each branch then loads the same span
             ' one year earlier.
             If StatusLookUp.EditValue = 1 Then
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), PrimaryLookUp.Text)
-                current = LoadStadioTable(_firstCaption, _endFilter)
+                current = LoadStadioTable(_startFilter, _endFilter)
                 ' CInt throws on non-numeric text. The Catch then alerts and returns Nothing.
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString())
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString())
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), (CInt(PrimaryLookUp.Text) - 1).ToString())
-                previous = LoadStadioTable(_firstCaption, _endFilter)
+                previous = LoadStadioTable(_startFilter, _endFilter)
             ElseIf StatusLookUp.EditValue = 2 Then
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
                 ' The month ends on its real last day. February in a leap year gives 29, and the
                 ' previous year is recomputed below, so it may give 28.
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.EditValue)), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
-                current = LoadStadioTable(_firstCaption, _endFilter)
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString())
+                current = LoadStadioTable(_startFilter, _endFilter)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString())
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.Text) - 1), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString())
-                previous = LoadStadioTable(_firstCaption, _endFilter)
+                previous = LoadStadioTable(_startFilter, _endFilter)
             Else
-                _firstCaption = EndDate.Text
+                _startFilter = EndDate.Text
                 _endFilter = StartDate.Text
-                current = LoadStadioTable(_firstCaption, _endFilter)
+                current = LoadStadioTable(_startFilter, _endFilter)
                 ' Both range ends move back one year so the comparison covers the matching span.
-                _firstCaption = ShiftDateBackOneYear(_firstCaption)
+                _startFilter = ShiftDateBackOneYear(_startFilter)
                 _endFilter = ShiftDateBackOneYear(_endFilter)
-                previous = LoadStadioTable(_firstCaption, _endFilter)
+                previous = LoadStadioTable(_startFilter, _endFilter)
             End If
             DataAccess.AddDecimalColumn(current, CallerVerifier.GetString2(-1142969046), True, String.Empty, Decimal.Zero, 4)
             If current Is Nothing Or previous Is Nothing Then Return current
@@ -163,26 +163,26 @@ Partial Public NotInheritable Class BalanceComparisonForm
             Dim current As DataTable
             Dim previous As DataTable
             If StatusLookUp.EditValue = 1 Then
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), PrimaryLookUp.Text)
-                current = LoadExodaTable(_firstCaption, _endFilter)
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString())
+                current = LoadExodaTable(_startFilter, _endFilter)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), (CInt(PrimaryLookUp.Text) - 1).ToString())
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), (CInt(PrimaryLookUp.Text) - 1).ToString())
-                previous = LoadExodaTable(_firstCaption, _endFilter)
+                previous = LoadExodaTable(_startFilter, _endFilter)
             ElseIf StatusLookUp.EditValue = 2 Then
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.EditValue)), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
-                current = LoadExodaTable(_firstCaption, _endFilter)
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString())
+                current = LoadExodaTable(_startFilter, _endFilter)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString())
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.Text) - 1), CInt(SecondaryLookUp.EditValue), (CInt(PrimaryLookUp.Text) - 1).ToString())
-                previous = LoadExodaTable(_firstCaption, _endFilter)
+                previous = LoadExodaTable(_startFilter, _endFilter)
             Else
-                _firstCaption = EndDate.Text
+                _startFilter = EndDate.Text
                 _endFilter = StartDate.Text
-                current = LoadExodaTable(_firstCaption, _endFilter)
-                _firstCaption = ShiftDateBackOneYear(_firstCaption)
+                current = LoadExodaTable(_startFilter, _endFilter)
+                _startFilter = ShiftDateBackOneYear(_startFilter)
                 _endFilter = ShiftDateBackOneYear(_endFilter)
-                previous = LoadExodaTable(_firstCaption, _endFilter)
+                previous = LoadExodaTable(_startFilter, _endFilter)
             End If
             DataAccess.AddDecimalColumn(current, CallerVerifier.GetString2(-1142966587), True, String.Empty, Decimal.Zero, 4)
             ' The per-unit value is this year's value divided by FirstTextBox. For example, 5000 /

@@ -12,27 +12,27 @@ Partial Public NotInheritable Class BalanceComparisonForm
             ' Any value other than 1 or 2, including an empty selection, falls through to the
             ' range branch.
             If StatusLookUp.EditValue = 1 Then
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971266), PrimaryLookUp.Text)
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971314), PrimaryLookUp.Text)
             ElseIf StatusLookUp.EditValue = 2 Then
-                _firstCaption = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
+                _startFilter = String.Format(CallerVerifier.GetString2(-1142971298), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
                 ' The end bound uses the number of days in the chosen month and year, so the range
                 ' stops at that month's last day.
                 _endFilter = String.Format(CallerVerifier.GetString2(-1142971358), AppHelper.GetDaysInMonth(CByte(SecondaryLookUp.EditValue), CInt(PrimaryLookUp.EditValue)), CInt(SecondaryLookUp.EditValue), PrimaryLookUp.Text)
             Else
                 ' In range mode both bounds are taken as raw editor text. That text must be in the
                 ' format ShiftDateBackOneYear parses.
-                _firstCaption = EndDate.Text
+                _startFilter = EndDate.Text
                 _endFilter = StartDate.Text
             End If
-            Dim ins_history As DataTable = LoadYperTable(_firstCaption, _endFilter)
+            Dim ins_history As DataTable = LoadYperTable(_startFilter, _endFilter)
             ' The period bounds are shifted only after the current-period table has loaded,
             ' because these fields are overwritten. The second load therefore reads the same span
             ' one year earlier. An unparseable bound throws here, and the Catch below turns that
             ' into Nothing.
-            _firstCaption = ShiftDateBackOneYear(_firstCaption)
+            _startFilter = ShiftDateBackOneYear(_startFilter)
             _endFilter = ShiftDateBackOneYear(_endFilter)
-            Dim sol_history As DataTable = LoadYperTable(_firstCaption, _endFilter)
+            Dim sol_history As DataTable = LoadYperTable(_startFilter, _endFilter)
             DataAccess.AddDecimalColumn(ins_history, CallerVerifier.GetString2(-1142969046), True, String.Empty, Decimal.Zero, 7)
             ' Or evaluates both tests. If either load returned Nothing, the table goes back
             ' without ratios, and the total editors keep their earlier values.
@@ -61,10 +61,10 @@ Partial Public NotInheritable Class BalanceComparisonForm
             If StatusLookUp.EditValue = 1 Or StatusLookUp.EditValue = 3 Then
                 FirstTextBox.EditValue = DataAccess.SumColumn(ins_history, CallerVerifier.GetString2(-1143035563))
                 EighthTextBox.EditValue = DataAccess.SumColumn(sol_history, CallerVerifier.GetString2(-1143035563))
-                CostTextBox.EditValue = DataAccess.SumColumn(ins_history, CallerVerifier.GetString2(-1142965746))
+                SecondTextBox.EditValue = DataAccess.SumColumn(ins_history, CallerVerifier.GetString2(-1142965746))
                 SeventhTextBox.EditValue = DataAccess.SumColumn(sol_history, CallerVerifier.GetString2(-1142965746))
             ElseIf StatusLookUp.EditValue = 2 Then
-                FillEditorsFromRow(ins_history, FirstTextBox, CostTextBox)
+                FillEditorsFromRow(ins_history, FirstTextBox, SecondTextBox)
                 FillEditorsFromRow(sol_history, EighthTextBox, SeventhTextBox)
             End If
             Return ins_history
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
     End Function
 
     Private Sub OnPreviewClick(sender As Object, e As EventArgs)
-        GridHelper.ExportGridToExcel(ComparisonGrid)
+        GridHelper.ExportGridToExcel(HistoryGrid)
     End Sub
 
     Private Sub OnOpenFirstGridReport(sender As Object, e As EventArgs)
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
 
     Private Sub OnOpenSecondGridReport(sender As Object, e As EventArgs)
         Try
-            Dim dt As DataTable = TryCast(ComparisonGrid.DataSource, DataTable)
+            Dim dt As DataTable = TryCast(HistoryGrid.DataSource, DataTable)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1142965277)) Then
                 Dim yeni As New ChartForm(dt, CallerVerifier.GetString2(-1142965353), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1142957684), 1024, 728, True)
                 AddOwnedForm(yeni)
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
 
     Private Sub OnOpenSecondDetailReport(sender As Object, e As EventArgs)
         Try
-            Dim dt As DataTable = TryCast(ComparisonGrid.DataSource, DataTable)
+            Dim dt As DataTable = TryCast(HistoryGrid.DataSource, DataTable)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1142965314)) Then
                 Dim yeni As New DataChartForm(dt, CallerVerifier.GetString2(-1142965430), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1142957684), 1024, 728, True)
                 AddOwnedForm(yeni)
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
 
     Private Sub OnOpenSixthDetailReport(sender As Object, e As EventArgs)
         Try
-            Dim dt As DataTable = TryCast(ComparisonGrid.DataSource, DataTable)
+            Dim dt As DataTable = TryCast(HistoryGrid.DataSource, DataTable)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1142965314)) Then
                 Dim yeni As New DataChartForm(dt, CallerVerifier.GetString2(-1142965045), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1144887269), 1024, 728, True)
                 AddOwnedForm(yeni)

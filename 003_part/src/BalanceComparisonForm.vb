@@ -9,6 +9,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
 
 
     Private _highlightEditor As RepositoryItemTextEdit
+    Private _startFilter As String
     Private _endFilter As String
     Private _queryText As String
     Private _textValueFour As String

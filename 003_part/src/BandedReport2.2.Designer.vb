@@ -61,6 +61,7 @@ Partial NotInheritable Class BandedReport2
     Friend WithEvents XRLine58 As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents XRLabel59 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XRLabel60 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XRLabel61 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents PageFooterBand61 As DevExpress.XtraReports.UI.PageFooterBand
     Friend WithEvents XRPageInfo62 As DevExpress.XtraReports.UI.XRPageInfo
     Friend WithEvents XRLabel63 As DevExpress.XtraReports.UI.XRLabel

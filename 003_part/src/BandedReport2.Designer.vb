@@ -18,15 +18,10 @@ Partial NotInheritable Class BandedReport2
     'Required by the XtraReport designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents _detailBand As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents _topMarginBand As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents _bottomMarginBand As DevExpress.XtraReports.UI.BottomMarginBand
     Friend WithEvents _reportHeaderBand As DevExpress.XtraReports.UI.ReportHeaderBand
     Friend WithEvents _reportFooterBand As DevExpress.XtraReports.UI.ReportFooterBand
-    Friend WithEvents _nestedDetailReport As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents _nestedDetailBand As DevExpress.XtraReports.UI.DetailBand
-    Friend WithEvents _headerTable As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents _headerTableRow As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents _headerCell1 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell2 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell3 As DevExpress.XtraReports.UI.XRTableCell
@@ -34,7 +29,6 @@ Partial NotInheritable Class BandedReport2
     Friend WithEvents _headerCell5 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell6 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell7 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _groupHeaderBand As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents _groupTable As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents _groupTableRow As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents _groupCell1 As DevExpress.XtraReports.UI.XRTableCell
@@ -123,6 +117,8 @@ Partial NotInheritable Class BandedReport2
     Friend WithEvents HeaderRowCellTwelve As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents HeaderRowCellThirteen As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents HeaderRowCellFourteen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents HeaderRowCellFifteen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents HeaderRowCellSixteen As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents HeaderFooterLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents HeaderFooterNoteLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents ItemCellOne As DevExpress.XtraReports.UI.XRTableCell

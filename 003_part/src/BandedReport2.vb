@@ -23,7 +23,7 @@ Partial Public NotInheritable Class BandedReport2
         XRLabel63 = New DevExpress.XtraReports.UI.XRLabel()
         XRLabel60 = New DevExpress.XtraReports.UI.XRLabel()
         XRLabel59 = New DevExpress.XtraReports.UI.XRLabel()
-        SetXRLabel61(New DevExpress.XtraReports.UI.XRLabel())
+        Me.XRLabel61 = New DevExpress.XtraReports.UI.XRLabel()
         XRLabel41 = New DevExpress.XtraReports.UI.XRLabel()
         XRLabel42 = New DevExpress.XtraReports.UI.XRLabel()
         XRLabel43 = New DevExpress.XtraReports.UI.XRLabel()
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class BandedReport2
         HeaderRowCellSeven = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellEight = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellNine = New DevExpress.XtraReports.UI.XRTableCell()
-        SetHeaderRowCellFifteen(New DevExpress.XtraReports.UI.XRTableCell())
+        Me.HeaderRowCellFifteen = New DevExpress.XtraReports.UI.XRTableCell()
         NestedGroupHeader = New DevExpress.XtraReports.UI.GroupHeaderBand()
         HeaderTopRule = New DevExpress.XtraReports.UI.XRLine()
         XRTable80 = New DevExpress.XtraReports.UI.XRTable()
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class BandedReport2
         HeaderRowCellThirteen = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellEleven = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellTwelve = New DevExpress.XtraReports.UI.XRTableCell()
-        SetHeaderRowCellSixteen(New DevExpress.XtraReports.UI.XRTableCell())
+        Me.HeaderRowCellSixteen = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellFourteen = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderValueCell = New DevExpress.XtraReports.UI.XRTableCell()
         NestedGroupFooter = New DevExpress.XtraReports.UI.GroupFooterBand()
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class BandedReport2
         CType(XRTable73, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(XRTable80, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
-        DetailBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel63, XRLabel60, XRLabel59, GetXRLabel61(), XRLabel41, XRLabel42, XRLabel43, XRLabel44, XRLabel45, XRLabel46, XRLabel47, XRLabel48, XRLabel49, XRLabel50, XRLabel51, XRLabel52, XRLabel53, XRLabel54, XRLabel55, XRLabel56, XRLabel57, XRLine58})
+        DetailBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {XRLabel63, XRLabel60, XRLabel59, XRLabel61, XRLabel41, XRLabel42, XRLabel43, XRLabel44, XRLabel45, XRLabel46, XRLabel47, XRLabel48, XRLabel49, XRLabel50, XRLabel51, XRLabel52, XRLabel53, XRLabel54, XRLabel55, XRLabel56, XRLabel57, XRLine58})
         DetailBand1.Dpi = 254.0!
         DetailBand1.HeightF = 263.3958!
         DetailBand1.Name = CallerVerifier.GetString2(-1142291141)
@@ -197,14 +197,14 @@ Partial Public NotInheritable Class BandedReport2
         XRLabel59.SizeF = New System.Drawing.SizeF(360.469!, 55.56252!)
         XRLabel59.StylePriority.UseFont = False
         XRLabel59.Text = CallerVerifier.GetString2(-1144180155)
-        GetXRLabel61().Borders = DevExpress.XtraPrinting.BorderSide.None
-        GetXRLabel61().Dpi = 254.0!
-        GetXRLabel61().LocationFloat = New DevExpress.Utils.PointFloat(2281.885!, 185.2084!)
-        GetXRLabel61().Name = CallerVerifier.GetString2(-1144784320)
-        GetXRLabel61().Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
-        GetXRLabel61().SizeF = New System.Drawing.SizeF(110.2705!, 55.5625!)
-        GetXRLabel61().StylePriority.UseBorders = False
-        GetXRLabel61().Text = CallerVerifier.GetString2(-1142276897)
+        XRLabel61.Borders = DevExpress.XtraPrinting.BorderSide.None
+        XRLabel61.Dpi = 254.0!
+        XRLabel61.LocationFloat = New DevExpress.Utils.PointFloat(2281.885!, 185.2084!)
+        XRLabel61.Name = CallerVerifier.GetString2(-1144784320)
+        XRLabel61.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        XRLabel61.SizeF = New System.Drawing.SizeF(110.2705!, 55.5625!)
+        XRLabel61.StylePriority.UseBorders = False
+        XRLabel61.Text = CallerVerifier.GetString2(-1142276897)
         XRLabel41.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142373428))})
         XRLabel41.Dpi = 254.0!
         XRLabel41.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144180417), 10.0!)
@@ -886,7 +886,7 @@ Partial Public NotInheritable Class BandedReport2
         XRTable73.SizeF = New System.Drawing.SizeF(2729.593!, 58.20834!)
         XRTable73.StylePriority.UseBorderColor = False
         XRTable73.StylePriority.UseBorders = False
-        XRTableRow74.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell75, XRTableCell76, XRTableCell77, HeaderRowCellFive, HeaderRowCellFour, HeaderRowCellOne, HeaderRowCellThree, HeaderRowCellSix, HeaderRowCellSeven, HeaderRowCellEight, HeaderRowCellNine, GetHeaderRowCellFifteen()})
+        XRTableRow74.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell75, XRTableCell76, XRTableCell77, HeaderRowCellFive, HeaderRowCellFour, HeaderRowCellOne, HeaderRowCellThree, HeaderRowCellSix, HeaderRowCellSeven, HeaderRowCellEight, HeaderRowCellNine, HeaderRowCellFifteen})
         XRTableRow74.Dpi = 254.0!
         XRTableRow74.Name = CallerVerifier.GetString2(-1144178271)
         XRTableRow74.Weight = 1.0R
@@ -977,16 +977,16 @@ Partial Public NotInheritable Class BandedReport2
         HeaderRowCellNine.Text = CallerVerifier.GetString2(-1144192656)
         HeaderRowCellNine.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         HeaderRowCellNine.Weight = 0.1780399738571209R
-        GetHeaderRowCellFifteen().CanGrow = False
-        GetHeaderRowCellFifteen().DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370319), CallerVerifier.GetString2(-1144179510))})
-        GetHeaderRowCellFifteen().Dpi = 254.0!
-        GetHeaderRowCellFifteen().Name = CallerVerifier.GetString2(-1144178569)
-        GetHeaderRowCellFifteen().StylePriority.UseTextAlignment = False
+        HeaderRowCellFifteen.CanGrow = False
+        HeaderRowCellFifteen.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(CallerVerifier.GetString2(-1144180353), Nothing, CallerVerifier.GetString2(-1142370319), CallerVerifier.GetString2(-1144179510))})
+        HeaderRowCellFifteen.Dpi = 254.0!
+        HeaderRowCellFifteen.Name = CallerVerifier.GetString2(-1144178569)
+        HeaderRowCellFifteen.StylePriority.UseTextAlignment = False
         XrSummary9.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        GetHeaderRowCellFifteen().Summary = XrSummary9
-        GetHeaderRowCellFifteen().Text = CallerVerifier.GetString2(-1144178569)
-        GetHeaderRowCellFifteen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        GetHeaderRowCellFifteen().Weight = 0.23636603200546677R
+        HeaderRowCellFifteen.Summary = XrSummary9
+        HeaderRowCellFifteen.Text = CallerVerifier.GetString2(-1144178569)
+        HeaderRowCellFifteen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        HeaderRowCellFifteen.Weight = 0.23636603200546677R
         NestedGroupHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {HeaderTopRule, XRTable80})
         NestedGroupHeader.Dpi = 254.0!
         NestedGroupHeader.HeightF = 125.5414!
@@ -1014,7 +1014,7 @@ Partial Public NotInheritable Class BandedReport2
         XRTable80.StylePriority.UseFont = False
         XRTable80.StylePriority.UseTextAlignment = False
         XRTable80.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
-        XRTableRow81.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell82, XRTableCell83, XRTableCell84, HeaderRowCellTen, XRTableCell85, HeaderRowCellTwo, HeaderRowCellThirteen, HeaderRowCellEleven, HeaderRowCellTwelve, GetHeaderRowCellSixteen(), HeaderRowCellFourteen, HeaderValueCell})
+        XRTableRow81.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {XRTableCell82, XRTableCell83, XRTableCell84, HeaderRowCellTen, XRTableCell85, HeaderRowCellTwo, HeaderRowCellThirteen, HeaderRowCellEleven, HeaderRowCellTwelve, HeaderRowCellSixteen, HeaderRowCellFourteen, HeaderValueCell})
         XRTableRow81.Dpi = 254.0!
         XRTableRow81.Name = CallerVerifier.GetString2(-1144178681)
         XRTableRow81.Weight = 1.0R
@@ -1084,13 +1084,13 @@ Partial Public NotInheritable Class BandedReport2
         HeaderRowCellTwelve.Text = CallerVerifier.GetString2(-1143361819)
         HeaderRowCellTwelve.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         HeaderRowCellTwelve.Weight = 0.1703217561925144R
-        GetHeaderRowCellSixteen().CanGrow = False
-        GetHeaderRowCellSixteen().Dpi = 254.0!
-        GetHeaderRowCellSixteen().Name = CallerVerifier.GetString2(-1144192610)
-        GetHeaderRowCellSixteen().StylePriority.UseTextAlignment = False
-        GetHeaderRowCellSixteen().Text = CallerVerifier.GetString2(-1144211970)
-        GetHeaderRowCellSixteen().TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        GetHeaderRowCellSixteen().Weight = 0.0991739664468318R
+        HeaderRowCellSixteen.CanGrow = False
+        HeaderRowCellSixteen.Dpi = 254.0!
+        HeaderRowCellSixteen.Name = CallerVerifier.GetString2(-1144192610)
+        HeaderRowCellSixteen.StylePriority.UseTextAlignment = False
+        HeaderRowCellSixteen.Text = CallerVerifier.GetString2(-1144211970)
+        HeaderRowCellSixteen.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        HeaderRowCellSixteen.Weight = 0.0991739664468318R
         HeaderRowCellFourteen.CanGrow = False
         HeaderRowCellFourteen.Dpi = 254.0!
         HeaderRowCellFourteen.Name = CallerVerifier.GetString2(-1144177906)

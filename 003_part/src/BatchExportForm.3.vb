@@ -29,7 +29,7 @@ Partial Public Class BatchExportForm
                 ' The list is handed over whole. The refresh below runs only if this call returns
                 ' without throwing.
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -47,7 +47,7 @@ Partial Public Class BatchExportForm
                 ' This is the same two-statement pattern as QueueSelectedPagesJob, with
                 ' StatusLookup and different fragments in both statements.
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -65,13 +65,13 @@ Partial Public Class BatchExportForm
     End Sub
 
     Private Sub ReportThirdFlag(sender As Object, e As System.EventArgs)
-        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143627090) & GridHelper.GetLookUpEditText(Leg_TieneProgAsili, False) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
+        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143627090) & GridHelper.GetLookUpEditText(sizeLookUp, False) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
         SendReport(_commandText)
     End Sub
 
 
     Private Sub ReportFourthFlag(sender As Object, e As System.EventArgs)
-        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993481) & GridHelper.GetLookUpEditText(Leg_TieneProgrammazioneLavoro, False) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
+        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993481) & GridHelper.GetLookUpEditText(outputLookUp, False) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
         SendReport(_commandText)
     End Sub
 
@@ -104,7 +104,7 @@ Partial Public Class BatchExportForm
                 Else
                     DataAccess2.ExecuteWithStatus(_commandText, 100, True, True, True)
                 End If
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -128,15 +128,15 @@ Partial Public Class BatchExportForm
             Try
                 Dim mylist As List(Of String) = New List(Of String)
                 ' When checked, the statement is extended with a BuildQualifiedPath fragment. Both
-                ' forms share the same prefix, filter and session tag. CheckEdit2 also drives
+                ' forms share the same prefix, filter and session tag. LogCheck also drives
                 ' QueueAlternateTextBatchJob.
-                If CheckEdit2.Checked Then
+                If LogCheck.Checked Then
                     mylist.Add(CallerVerifier.GetString2(-1143634125) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142993681), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
                 Else
                     mylist.Add(CallerVerifier.GetString2(-1143634125) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
                 End If
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -154,9 +154,9 @@ Partial Public Class BatchExportForm
                 Dim mylist As List(Of String) = New List(Of String)
 
 
-                ' This reads the same CheckEdit2 that QueueTextBatchJob reads, not a control of
+                ' This reads the same LogCheck that QueueTextBatchJob reads, not a control of
                 ' its own.
-                If CheckEdit2.Checked Then
+                If LogCheck.Checked Then
                     mylist.Add(CallerVerifier.GetString2(-1143633701) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142993704), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
                 Else
                     mylist.Add(CallerVerifier.GetString2(-1143633701) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
@@ -164,7 +164,7 @@ Partial Public Class BatchExportForm
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
 
 
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -180,22 +180,22 @@ Partial Public Class BatchExportForm
 
 
     Private Sub QueueCheckedTextBatchJob(sender As Object, e As System.EventArgs)
-        If GetInputText1.Text = String.Empty Then
+        If sizeTextEdit.Text = String.Empty Then
             _filterText = String.Empty
         Else
-            _filterText = AppHelper.EscapeQuotes(GetInputText1.Text)
+            _filterText = AppHelper.EscapeQuotes(sizeTextEdit.Text)
         End If
         If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143634625)), _pendingItems.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             Try
                 Dim mylist As List(Of String) = New List(Of String)
-                ' Unlike the two text batch jobs, this handler is driven by GetOptionCheck1.
-                If GetOptionCheck1.Checked Then
+                ' Unlike the two text batch jobs, this handler is driven by sizeCheckEdit.
+                If sizeCheckEdit.Checked Then
                     mylist.Add(CallerVerifier.GetString2(-1143633853) & _filterText & CallerVerifier.GetString2(-1143633888) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142996912), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
                 Else
                     mylist.Add(CallerVerifier.GetString2(-1143633853) & _filterText & CallerVerifier.GetString2(-1143633888) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
                 End If
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -229,7 +229,7 @@ Partial Public Class BatchExportForm
             End If
             ' The detail view is refreshed only when slot 15 is registered. Because this is inside
             ' the Try, a failed statement skips the refresh.
-            If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ShowDetailItemClick(Nothing, Nothing)
+            If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
         Catch ex As Exception
             ' Any failure, including one raised by the refresh, is shown as a message and the form
             ' stays open.
@@ -240,9 +240,9 @@ Partial Public Class BatchExportForm
 
     Private Sub OpenLookupDialog(sender As Object, e As System.EventArgs)
 
-        ' A DBNull selection is sent to the dialog as "0". GetChoiceList1 is the same control that
+        ' A DBNull selection is sent to the dialog as "0". extraSecondLookUp is the same control that
         ' ReportSixthFlag later reads.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143633778)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), GetChoiceList1, 350, 600, CStr(IIf(IsDBNull(GetChoiceList1.EditValue), 0, GetChoiceList1.EditValue)), Nothing, 37)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143633778)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), extraSecondLookUp, 350, 600, CStr(IIf(IsDBNull(extraSecondLookUp.EditValue), 0, extraSecondLookUp.EditValue)), Nothing, 37)
 
     End Sub
 
@@ -253,9 +253,9 @@ Partial Public Class BatchExportForm
 
 
     Private Sub ReportSixthFlag(sender As Object, e As System.EventArgs)
-        ' This reads GetChoiceList1, the control handed to OpenLookupDialog, so the value written
+        ' This reads extraSecondLookUp, the control handed to OpenLookupDialog, so the value written
         ' is whatever that control holds when clicked.
-        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143633805) & GridHelper.GetLookUpEditText(GetChoiceList1, False) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
+        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143633805) & GridHelper.GetLookUpEditText(extraSecondLookUp, False) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
         SendReport(_commandText)
     End Sub
 

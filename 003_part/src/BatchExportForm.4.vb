@@ -19,9 +19,9 @@ Partial Public NotInheritable Class BatchExportForm
             ' The two commands differ in one fragment only. Inside each branch the IIf always
             ' yields the same mode, "online" here and "offline" below.
             If DataAccess.IsDirty Then
-                _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, "online", "offline") & CallerVerifier.GetString2(-1143633904) & AppHelper.EscapeQuotes(GetInputText2().Text) & CallerVerifier.GetString2(-1143633413) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
+                _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, "online", "offline") & CallerVerifier.GetString2(-1143633904) & AppHelper.EscapeQuotes(modeTextEdit.Text) & CallerVerifier.GetString2(-1143633413) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
             Else
-                _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, "online", "offline") & CallerVerifier.GetString2(-1143633904) & AppHelper.EscapeQuotes(GetInputText2().Text) & CallerVerifier.GetString2(-1143633458) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
+                _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, "online", "offline") & CallerVerifier.GetString2(-1143633904) & AppHelper.EscapeQuotes(modeTextEdit.Text) & CallerVerifier.GetString2(-1143633458) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
             End If
 
             ' IsDirty picks the executor: the shared connection when set, otherwise DataAccess2.
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class BatchExportForm
 
             ' The refresh is skipped when no list is registered in that slot.
             If ServiceRegistry.GetSlot15() IsNot Nothing Then
-                ServiceRegistry.GetSlot15().RefreshItemClick(Nothing, Nothing)
+                ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             End If
 
         Catch ex As Exception
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class BatchExportForm
     ''' Unlike the other send actions, this one asks for no confirmation.
     ''' </summary>
     Private Sub QueueCommandText(ByVal sender As Object, ByVal e As System.EventArgs)
-        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, "online", "offline") & CallerVerifier.GetString2(-1143633455) & AppHelper.EscapeQuotes(GridHelper.GetLookUpEditText(GetChoiceList3(), True)) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
+        _commandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, "online", "offline") & CallerVerifier.GetString2(-1143633455) & AppHelper.EscapeQuotes(GridHelper.GetLookUpEditText(ChoiceList3, True)) & CallerVerifier.GetString2(-1144495519) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262)
 
         SendReport(_commandText)
     End Sub
@@ -94,8 +94,8 @@ Partial Public NotInheritable Class BatchExportForm
 
                 ' When the lookup is not valid, any existing document type is cleared rather than
                 ' kept.
-                If GridHelper.ValidateLookUpEdit(GetChoiceList4(), String.Empty, False, False) Then
-                    myAction.Parastatiko = DirectCast(GetChoiceList4().EditValue, Integer?)
+                If GridHelper.ValidateLookUpEdit(ChoiceList4, String.Empty, False, False) Then
+                    myAction.Parastatiko = DirectCast(ChoiceList4.EditValue, Integer?)
                 Else
                     myAction.Parastatiko = Nothing
                 End If
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class BatchExportForm
             End If
 
             If ServiceRegistry.GetSlot15() IsNot Nothing Then
-                ServiceRegistry.GetSlot15().RefreshItemClick(Nothing, Nothing)
+                ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             End If
 
         Catch ex As Exception
@@ -151,10 +151,10 @@ Partial Public NotInheritable Class BatchExportForm
 
         ' Empty text stays empty, and anything else is quote-escaped before it goes into the
         ' query.
-        If GetInputText3().Text = String.Empty Then
+        If historyTextEdit.Text = String.Empty Then
             _filterText = String.Empty
         Else
-            _filterText = AppHelper.EscapeQuotes(GetInputText3().Text)
+            _filterText = AppHelper.EscapeQuotes(historyTextEdit.Text)
         End If
 
         ' The count shown is _pendingItems.Length, not the number of search matches.
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class BatchExportForm
 
             ' When checked, the query gets an extra clause on a qualified path instead of the
             ' plain ending.
-            If GetOptionCheck2().Checked Then
+            If historyCheckEdit.Checked Then
                 myQueries.Add(CallerVerifier.GetString2(-1143633389) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142993713), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
             Else
                 myQueries.Add(CallerVerifier.GetString2(-1143633389) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class BatchExportForm
             DataAccess2.RunScriptsWithProgressAndSql(Me, myQueries, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
 
             If ServiceRegistry.GetSlot15() IsNot Nothing Then
-                ServiceRegistry.GetSlot15().RefreshItemClick(Nothing, Nothing)
+                ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
             End If
 
         Catch ex As Exception

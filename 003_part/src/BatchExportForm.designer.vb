@@ -71,4 +71,9 @@ Partial Class BatchExportForm
     Friend WithEvents ThresholdLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ThresholdLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents DiscardButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ArgumentLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SecondSourceLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TieneProgramma As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ChoiceList3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ChoiceList4 As DevExpress.XtraEditors.LookUpEdit
 End Class

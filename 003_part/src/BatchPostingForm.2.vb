@@ -110,4 +110,10 @@ Partial Public NotInheritable Class BatchPostingForm
         Catch
         End Try
     End Sub
+    Friend WithEvents GroupChoice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TypeChoice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FirstChoice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SecondChoice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents NoteText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents HeaderLabel As DevExpress.XtraEditors.LabelControl
 End Class

@@ -115,11 +115,11 @@ Partial Public NotInheritable Class BatchPostingForm
 
         _selectedIds.Clear()
 
-        PostingProgress.Properties.Step = 1
-        PostingProgress.Properties.PercentView = False
-        PostingProgress.Properties.Maximum = _selectedFiles.Length
-        PostingProgress.Properties.Minimum = 0
-        PostingProgress.EditValue = 0
+        ImportProgress.Properties.Step = 1
+        ImportProgress.Properties.PercentView = False
+        ImportProgress.Properties.Maximum = _selectedFiles.Length
+        ImportProgress.Properties.Minimum = 0
+        ImportProgress.EditValue = 0
 
         placeId = 0
         extraValue = String.Empty
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class BatchPostingForm
             flagged = CBool(sqlCommand.ExecuteScalar)
 
             For index = 0 To _selectedFiles.Length - 1
-                _currentRow = _ordersTable.Rows.Find(Convert.ToInt32(_selectedFiles(index)))
+                _currentRow = _firstTable.Rows.Find(Convert.ToInt32(_selectedFiles(index)))
 
                 If _currentRow Is Nothing Then
                     XtraMessageBox.Show(String.Format(CallerVerifier.GetString2(-1142936764), _selectedFiles(index)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -174,9 +174,9 @@ Partial Public NotInheritable Class BatchPostingForm
                 End If
 
                 Application.DoEvents()
-                PostingProgress.PerformStep()
-                PostingProgress.Update()
-                PathLabel.Text = _currentIndex + 1
+                ImportProgress.PerformStep()
+                ImportProgress.Update()
+                PathLabel.Text = index + 1
                 PathLabel.Refresh()
 
                 sql = CallerVerifier.GetString2(-1142936335) & AppHelper.EscapeQuotes(_currentRow(CallerVerifier.GetString2(-1143172903)).ToString) & CallerVerifier.GetString2(-1144101318)
@@ -620,7 +620,7 @@ Partial Public NotInheritable Class BatchPostingForm
                 If documentId > 0 Then
                     _selectedIds.Add(documentId)
 
-                    itemsView = _itemsTable.DefaultView
+                    itemsView = _secondTable.DefaultView
                     itemsView.RowFilter = CallerVerifier.GetString2(-1142935604) & _currentRow(CallerVerifier.GetString2(-1143174185)) & CallerVerifier.GetString2(-1144100262)
 
                     For Each itemRow In itemsView
@@ -850,7 +850,7 @@ Partial Public NotInheritable Class BatchPostingForm
         flagged = CBool(oleCommand.ExecuteScalar)
 
         For index = 0 To _selectedFiles.Length - 1
-            _currentRow = _ordersTable.Rows.Find(Convert.ToInt32(_selectedFiles(index)))
+            _currentRow = _firstTable.Rows.Find(Convert.ToInt32(_selectedFiles(index)))
 
             If _currentRow Is Nothing Then
                 XtraMessageBox.Show(String.Format(CallerVerifier.GetString2(-1142936764), _selectedFiles(index)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -859,9 +859,9 @@ Partial Public NotInheritable Class BatchPostingForm
             End If
 
             Application.DoEvents()
-            PostingProgress.PerformStep()
-            PostingProgress.Update()
-            PathLabel.Text = _currentIndex + 1
+            ImportProgress.PerformStep()
+            ImportProgress.Update()
+            PathLabel.Text = index + 1
             PathLabel.Refresh()
 
             sql = CallerVerifier.GetString2(-1142936335) & AppHelper.EscapeQuotes(_currentRow(CallerVerifier.GetString2(-1143172903)).ToString) & CallerVerifier.GetString2(-1144101318)
@@ -1316,7 +1316,7 @@ Partial Public NotInheritable Class BatchPostingForm
             If documentId > 0 Then
                 _selectedIds.Add(documentId)
 
-                itemsView = _itemsTable.DefaultView
+                itemsView = _secondTable.DefaultView
                 itemsView.RowFilter = CallerVerifier.GetString2(-1142935604) & _currentRow(CallerVerifier.GetString2(-1143174185)) & CallerVerifier.GetString2(-1144100262)
 
                 For Each itemRow In itemsView

@@ -745,6 +745,15 @@ Partial Public NotInheritable Class BatchPostingForm
         Me.MainTabControl.ResumeLayout(False)
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.GroupChoice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TypeChoice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.FirstChoice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SecondChoice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.NoteText = New DevExpress.XtraEditors.TextEdit()
+        Me.HeaderLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.Controls.Add(DockedPanel(Me.GroupChoice, Me.TypeChoice, Me.FirstChoice, Me.SecondChoice, Me.NoteText, Me.HeaderLabel))
     End Sub
 
 End Class

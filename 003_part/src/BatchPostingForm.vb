@@ -26,6 +26,8 @@ Partial Public NotInheritable Class BatchPostingForm
     Private _selectedFiles() As String
     Private _queryText As String
     Private _statusText As String
+    Private _recordText As String
+    Private _postedIdsText As String
     ''' <summary>
     ''' This starts as an empty list, never Nothing, so code can add to it without a null check.
     ''' </summary>

@@ -76,7 +76,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                         e.Cancel = True
                         Exit Sub
                     Else
-                        SaveAsync(Nothing, Nothing)
+                        SavePendingRecord(Nothing, Nothing)
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
@@ -116,31 +116,31 @@ Partial Public NotInheritable Class BatchProcessForm2
                 Dim drv As DataRowView = CategoryLookUp.Properties.GetDataSourceRowByKeyValue(CategoryLookUp.EditValue)
                 ' When new rows are not auto-numbered, the distribution settings are ignored.
                 If _autoNumberNewRows = False Then
-                    vendorRepositoryLookUp.Tag = " p_id_no = " & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " p_id_no = " & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 ElseIf DataAccess.SettingsKey.GetValue("ck_dist", False) = 1 And DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString.Length > 0 Then
                     ' The stored list is semicolon separated but an IN clause needs commas, so
                     ' "3;7;9" becomes "3,7,9".
                     Dim cities As String = DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString().Replace(";"c, ","c)
-                    vendorRepositoryLookUp.Tag = " ven_id_text in (" + cities + ")" & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " ven_id_text in (" + cities + ")" & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 Else
-                    vendorRepositoryLookUp.Tag = " p_id_no = " & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " p_id_no = " & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 End If
             Else
                 If _autoNumberNewRows = False Then
-                    vendorRepositoryLookUp.Tag = " ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 ElseIf DataAccess.SettingsKey.GetValue("ck_dist", False) = 1 And DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString.Length > 0 Then
                     Dim cities As String = DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString().Replace(";"c, ","c)
-                    vendorRepositoryLookUp.Tag = " ven_id_text in (" + cities + " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " ven_id_text in (" + cities + " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 Else
-                    vendorRepositoryLookUp.Tag = " ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 End If
             End If
             ' Tag is read back here as the lookup condition, so every branch above must set it
             ' before this call.
-            GridHelper.BindRepositoryLookUpFromFile(vendorRepositoryLookUp, CStr(vendorRepositoryLookUp.Tag), "vd_nm", "ven_id_text", String.Empty, False, 14)
+            GridHelper.BindRepositoryLookUpFromFile(_lookupEditor, CStr(_lookupEditor.Tag), "vd_nm", "ven_id_text", String.Empty, False, 14)
             ' The repository item is added to the grid before it is assigned as the column editor.
-            MainGrid.RepositoryItems.Add(vendorRepositoryLookUp)
-            DetailGridView.Columns("ven_id_text").ColumnEdit = vendorRepositoryLookUp
+            MainGrid.RepositoryItems.Add(_lookupEditor)
+            DetailGridView.Columns("ven_id_text").ColumnEdit = _lookupEditor
         Catch
 
         End Try
@@ -148,10 +148,10 @@ Partial Public NotInheritable Class BatchProcessForm2
 
     Private Sub CreateSecondaryEditor()
         Try
-            accountRepositoryLookUp.Tag = "where " & DataAccess.FormatLabelText("solbetor_fin_actnm", String.Empty, False) & ""
-            GridHelper.BindRepositoryLookUpFromFile(accountRepositoryLookUp, CStr(accountRepositoryLookUp.Tag), "rep_coa_code", "coa_code", String.Empty, False, 14)
-            MainGrid.RepositoryItems.Add(accountRepositoryLookUp)
-            DetailGridView.Columns("coa_code").ColumnEdit = accountRepositoryLookUp
+            _secondLookupEditor.Tag = "where " & DataAccess.FormatLabelText("solbetor_fin_actnm", String.Empty, False) & ""
+            GridHelper.BindRepositoryLookUpFromFile(_secondLookupEditor, CStr(_secondLookupEditor.Tag), "rep_coa_code", "coa_code", String.Empty, False, 14)
+            MainGrid.RepositoryItems.Add(_secondLookupEditor)
+            DetailGridView.Columns("coa_code").ColumnEdit = _secondLookupEditor
         Catch
         End Try
     End Sub
@@ -166,16 +166,16 @@ Partial Public NotInheritable Class BatchProcessForm2
                 ' A ven_chk of -1 shows suppliers flagged ven_fchk, and 1 shows those flagged
                 ' ven_schk. Any other value shows all suppliers.
                 If drv("ven_chk") = -1 Then
-                    vendorGridLookUp.View.ActiveFilterString = "ven_fchk = 1"
+                    _searchLookupEditor.View.ActiveFilterString = "ven_fchk = 1"
                 ElseIf drv("ven_chk") = 1 Then
-                    vendorGridLookUp.View.ActiveFilterString = "ven_schk = 1"
+                    _searchLookupEditor.View.ActiveFilterString = "ven_schk = 1"
                 Else
-                    vendorGridLookUp.View.ActiveFilterString = String.Empty
+                    _searchLookupEditor.View.ActiveFilterString = String.Empty
                 End If
             Else
                 ' Without auto-numbering, the category flags are ignored and no supplier filter
                 ' applies.
-                vendorGridLookUp.View.ActiveFilterString = String.Empty
+                _searchLookupEditor.View.ActiveFilterString = String.Empty
             End If
         Catch
         End Try

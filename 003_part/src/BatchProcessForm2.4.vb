@@ -65,7 +65,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     ' The statements have already run by this point, so a failure from here on
                     ' goes to the Catch and leaves the form open.
                     SalesReports.ProcessRecordCount(CInt(CategoryLookUp.EditValue))
-                    If ServiceRegistry.GetSlot14() IsNot Nothing Then ServiceRegistry.GetSlot14().RefreshList(Nothing, Nothing)
+                    If ServiceRegistry.GetSlot14() IsNot Nothing Then ServiceRegistry.GetSlot14().Export(Nothing, Nothing)
                     ' Clearing _isModified before Close makes ConfirmDiscardChanges report nothing
                     ' to save.
                     _closeOnNoRecord = True
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                 Dim dialogState As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
                 If dialogState = DialogResult.Yes Then
-                    SaveAsync(Nothing, Nothing)
+                    SavePendingRecord(Nothing, Nothing)
                 ElseIf dialogState = DialogResult.Cancel Then
                     Return
                 End If
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class BatchProcessForm2
             Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
                 If Not ValidateInput() Then Return False
-                SaveAsync(Nothing, Nothing)
+                SavePendingRecord(Nothing, Nothing)
                 Return True
             ElseIf answer = DialogResult.No Then
                 Return True
@@ -482,7 +482,7 @@ Partial Public NotInheritable Class BatchProcessForm2
             DeleteRecord(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F6 Then
-            SaveAsync(Nothing, Nothing)
+            SavePendingRecord(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F7 Then SaveRecord(Nothing, Nothing)
         ' Alt+Shift+F10 also matches the plain F10 test below, so it both changes the caption and
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                 Dim dialogState As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144832530)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If dialogState = DialogResult.Yes Then
                     If Not ValidateInput() Then Return
-                    SaveAsync(Nothing, Nothing)
+                    SavePendingRecord(Nothing, Nothing)
                 Else
                     If dialogState = DialogResult.No Then Return
                     If dialogState = DialogResult.Cancel Then Return

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     End Sub
 
     Private Sub OnNewItemClick(sender As Object, e As EventArgs)
-        SaveAsync(Nothing, Nothing)
+        SavePendingRecord(Nothing, Nothing)
     End Sub
 
     Private Sub ResetSorting(sender As Object, e As EventArgs)

@@ -52,7 +52,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     XtraMessageBox.Show(TranslationModule.Translate("Pas d'information a mettre dans l'historique"), TranslationModule.Translate("Comptabilisation"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
-                _pendingStatements.Add("" & ValueTextBox.Text & " a " & _historyCount.ToString & " historique and 'VSC Comptabilisation'" & ValueTextBox.Text & "")
+                _pendingStatements.Add("" & ValueTextBox.Text & " a " & _rowCount.ToString & " historique and 'VSC Comptabilisation'" & ValueTextBox.Text & "")
                 If DataAccess.IsDirty = True Then
                     _pendingStatements.Add("No Lieu de Facturation") '1
                     _pendingStatements.Add("Reférence") '2
@@ -223,8 +223,8 @@ Partial Public NotInheritable Class BatchProcessForm2
                     LicenseManager.UpdateUsageDate(DateSelector.DateTime)
                     ' The list refresh and caption update run only when slot 14 is registered.
                     If Not ServiceRegistry.GetSlot14() Is Nothing Then
-                        Call ServiceRegistry.GetSlot14().RefreshList(Nothing, Nothing)
-                        If Not _linkedForm Is Nothing Then
+                        Call ServiceRegistry.GetSlot14().Export(Nothing, Nothing)
+                        If Not _ownerForm Is Nothing Then
                             Call UpdateCaptions()
                         End If
                     End If

@@ -1208,5 +1208,10 @@ Partial Public NotInheritable Class BatchProcessForm2
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.ReferenceTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.HistoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Controls.Add(DockedPanel(Me.ReferenceTextBox, Me.HistoryLookUp))
     End Sub
 End Class

@@ -82,6 +82,9 @@ Partial Public NotInheritable Class BatchProcessForm2
     Private _hasDocument As Boolean = False
     Private _isPrinting As Boolean = False
     Private _lastError As String
+    Private _skipClosePrompt As Boolean
+    Private _selectSql As String
+    Private _savedIds As New List(Of Integer)
 
     ''' <summary>
     ''' Only autoNumberNewRows is required. Every other argument defaults to 0, False, an empty key
@@ -129,4 +132,6 @@ Partial Public NotInheritable Class BatchProcessForm2
         MyBase.Dispose(disposing)
     End Sub
 
+    Friend WithEvents ReferenceTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents HistoryLookUp As DevExpress.XtraEditors.LookUpEdit
 End Class

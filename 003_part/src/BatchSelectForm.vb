@@ -38,8 +38,8 @@ Public NotInheritable Class BatchSelectForm
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         ' The grid and view belong to the pending-orders screen. This form only writes cell values
         ' into them.
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         view.Columns.ColumnByFieldName("")
 
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
@@ -59,7 +59,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The paint flag and BeginUpdate are undone in Finally, so the grid is unlocked and
             ' refreshed even when a row throws partway through.
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.RowCount - 1
@@ -95,8 +95,8 @@ Public NotInheritable Class BatchSelectForm
             ' The order is EndUpdate, then the paint flag, then RefreshGrid, so the refresh runs
             ' with painting allowed again.
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -107,7 +107,7 @@ Public NotInheritable Class BatchSelectForm
             GridHelper.BindLookUpFromFile(LookupEdit, CStr(LookupEdit.Tag), "ServicesList", "Default Service", String.Empty, False, 12)
 
             ' The progress maximum for every button comes from this value.
-            rowcount = ServiceRegistry.GetSlot67().PendingOrdersView.DataRowCount
+            rowcount = ServiceRegistry.GetSlot67().MainGridView.DataRowCount
             ' Both bounds start at zero before the numeric mask is applied. An untouched range
             ' therefore selects only rows whose value is exactly 0.
             MinValueEdit.EditValue = 0D
@@ -123,8 +123,8 @@ Public NotInheritable Class BatchSelectForm
         End Try
     End Sub
     Private Sub RangeApplyButton_Click(sender As Object, e As EventArgs) Handles RangeApplyButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -137,7 +137,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.RowCount - 1
@@ -157,14 +157,14 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub ValueApplyButton_Click(sender As Object, e As EventArgs) Handles ValueApplyButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -177,7 +177,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.RowCount - 1
@@ -200,14 +200,14 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub TableLookupButton_Click(sender As Object, e As EventArgs) Handles TableLookupButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         Dim targetColumn As GridColumn
         Dim valueField As String
         Dim keyColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -230,7 +230,7 @@ Public NotInheritable Class BatchSelectForm
             ' Rows.Find below needs this key. Setting it throws if the key column holds duplicates
             ' or nulls, and the Catch then reports that error.
             PriceListTable.PrimaryKey = New DataColumn() {PriceListTable.Columns("")}
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             ' SelectAllCheck decides which price-list field supplies each row's threshold.
             If SelectAllCheck.Checked = True Then
@@ -260,14 +260,14 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub FlagFromTableButton_Click(sender As Object, e As EventArgs) Handles FlagFromTableButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         Dim flagTable As DataTable
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim keyColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -285,7 +285,7 @@ Public NotInheritable Class BatchSelectForm
             ' Unlike the price list, this table is local and is dropped when the click ends.
             flagTable = DatabaseHelper.FillTable(apsql, "", DatabaseHelper.BuildRecordText(0, String.Empty))
             flagTable.PrimaryKey = New DataColumn() {flagTable.Columns("")}
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.RowCount - 1
@@ -308,8 +308,8 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -348,8 +348,8 @@ Public NotInheritable Class BatchSelectForm
         End Try
     End Sub
     Private Sub ExtraButton_Click(sender As Object, e As EventArgs) Handles ExtraButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -362,7 +362,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.RowCount - 1
@@ -383,14 +383,14 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub MatchButton_Click(sender As Object, e As EventArgs) Handles MatchButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().PendingOrdersGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().PendingOrdersView
+        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
+        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("Default Service")
@@ -403,7 +403,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = True
+            ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.RowCount - 1
@@ -427,8 +427,8 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().SuppressBulkPaint = False
-            ServiceRegistry.GetSlot67().RefreshGrid(-1, False)
+            ServiceRegistry.GetSlot67().isModified = False
+            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub

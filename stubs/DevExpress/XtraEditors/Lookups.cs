@@ -353,6 +353,7 @@ namespace DevExpress.XtraEditors
         }
 
         public object GetSelectedDataRow() { return Properties.GetDataSourceRowByKeyValue(EditValue); }
+        public object GetDataSourceRowByKeyValue(object keyValue) { return Properties.GetDataSourceRowByKeyValue(keyValue); }
         public object GetColumnValue(string fieldName) { return ListData.GetValue(GetSelectedDataRow(), fieldName); }
         public int ItemIndex { get { return Properties.GetIndexByKeyValue(EditValue); } set { EditValue = Properties.GetKeyValue(value); } }
 
