@@ -2,6 +2,7 @@ Partial Public NotInheritable Class BatchProcessForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private _filePaths() As String
+    Private _savedIdsText As String
 
     Private Sub FormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed, MyBase.Load
         ' Any exception skips every later step; the Finally block still translates the form and
@@ -54,7 +55,7 @@ Partial Public NotInheritable Class BatchProcessForm
             ' caption unchanged.
             If _filePathsText.Length > 0 Then
                 _filePaths = _filePathsText.Split(","c)
-                GetFilePathsEdit().Text = _filePathsText
+                NotesMemo.Text = _filePathsText
                 ' The count is the number of comma-separated parts, including empty ones: "a,b,c"
                 ' gives 3 and "a,,b" also gives 3.
                 SecondTabPage.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170303)) & CallerVerifier.GetString2(-1144066716) & _filePaths.Length.ToString & CallerVerifier.GetString2(-1144100262)
@@ -85,14 +86,14 @@ Partial Public NotInheritable Class BatchProcessForm
             ' A stored value takes precedence over the application path. When neither exists, the
             ' mask is left as it was.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty) <> String.Empty Then
-                GetDateFormatEdit().Properties.Mask.EditMask = CStr(CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty))
-                GetDateFormatEdit().Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Simple
+                PathEdit.Properties.Mask.EditMask = CStr(CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty))
+                PathEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Simple
             ElseIf MainMenuHelper.ApplicationPath.Length > 0 Then
-                GetDateFormatEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
-                GetDateFormatEdit().Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Simple
+                PathEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
+                PathEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Simple
             End If
             ' Set after the mask, so the text is entered under the mask chosen above.
-            GetDateFormatEdit().Text = FormLauncher.ConnectionLabel
+            PathEdit.Text = FormLauncher.ConnectionLabel
         Catch ert As System.Exception
             GridHelper.ShowTimedAlert(ert.Message.ToString, 10000)
         Finally

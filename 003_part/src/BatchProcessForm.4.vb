@@ -21,9 +21,9 @@ Partial Class BatchProcessForm
 
         _selectedIds.Clear()
         _savedIdsText = String.Empty
-        GetCancelButton().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968))
-        GetCancelButton().Visible = False
-        If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143169343)), _documentIds.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1143169492)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> System.Windows.Forms.DialogResult.Yes Then
+        CancelBatchButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968))
+        CancelBatchButton.Visible = False
+        If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143169343)), _filePaths.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1143169492)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> System.Windows.Forms.DialogResult.Yes Then
             Exit Sub
         End If
 
@@ -183,8 +183,8 @@ Partial Class BatchProcessForm
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
                     text = CStr(RegionChoice.EditValue)
                     valueList &= text & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144016215)
-                    If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
-                        areaValue = CStr(GetAreaChoice().EditValue)
+                    If GridHelper.ValidateLookUpEdit(AreaChoice, String.Empty, False, False) Then
+                        areaValue = CStr(AreaChoice.EditValue)
                     Else
                         areaValue = CallerVerifier.GetString2(-1144224437)
                     End If
@@ -192,7 +192,7 @@ Partial Class BatchProcessForm
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     valueList += CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1143172903)))) & CallerVerifier.GetString2(-1144016215)
-                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(PortEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
                         valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     Else
@@ -310,15 +310,15 @@ Partial Class BatchProcessForm
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
                         text = CStr(RegionChoice.EditValue)
                         valueList &= text & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144016215)
-                        If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
-                            areaValue = CStr(GetAreaChoice().EditValue)
+                        If GridHelper.ValidateLookUpEdit(AreaChoice, String.Empty, False, False) Then
+                            areaValue = CStr(AreaChoice.EditValue)
                         Else
                             areaValue = CallerVerifier.GetString2(-1144224437)
                         End If
                         text = areaValue
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
-                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(PortEdit.Text) & CallerVerifier.GetString2(-1144016215)
                         If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
                             valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                         Else
@@ -674,8 +674,8 @@ Partial Class BatchProcessForm
             Try
                 sqlTrans.Commit()
                 _savedIdsText = GridHelper.JoinIntegerList(_selectedIds, CallerVerifier.GetString2(-1144066343), True)
-                GetCancelButton().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968)) & CallerVerifier.GetString2(-1144118488) & _selectedIds.Count.ToString
-                GetCancelButton().Visible = True
+                CancelBatchButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968)) & CallerVerifier.GetString2(-1144118488) & _selectedIds.Count.ToString
+                CancelBatchButton.Visible = True
                 GridHelper.ShowWarningNotice(String.Empty)
             Catch ex As Exception
                 sqlTrans.Rollback()
@@ -760,8 +760,8 @@ Partial Class BatchProcessForm
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
                     text = CStr(RegionChoice.EditValue)
                     valueList &= text & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144506512)
-                    If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
-                        areaValue = CStr(GetAreaChoice().EditValue)
+                    If GridHelper.ValidateLookUpEdit(AreaChoice, String.Empty, False, False) Then
+                        areaValue = CStr(AreaChoice.EditValue)
                     Else
                         areaValue = CallerVerifier.GetString2(-1144224437)
                     End If
@@ -769,7 +769,7 @@ Partial Class BatchProcessForm
                     valueList &= text & CallerVerifier.GetString2(-1144066343)
                     valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     valueList += CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(CStr(docRow(CallerVerifier.GetString2(-1143172903)))) & CallerVerifier.GetString2(-1144016215)
-                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                    valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(PortEdit.Text) & CallerVerifier.GetString2(-1144016215)
                     If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
                         valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     Else
@@ -893,15 +893,15 @@ Partial Class BatchProcessForm
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
                         text = CStr(RegionChoice.EditValue)
                         valueList &= text & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144506512)
-                        If GridHelper.ValidateLookUpEdit(GetAreaChoice(), String.Empty, False, False) Then
-                            areaValue = CStr(GetAreaChoice().EditValue)
+                        If GridHelper.ValidateLookUpEdit(AreaChoice, String.Empty, False, False) Then
+                            areaValue = CStr(AreaChoice.EditValue)
                         Else
                             areaValue = CallerVerifier.GetString2(-1144224437)
                         End If
                         text = areaValue
                         valueList &= text & CallerVerifier.GetString2(-1144066343)
                         valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServerNameEdit.Text) & CallerVerifier.GetString2(-1144016215)
-                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(GetDocumentEdit().Text) & CallerVerifier.GetString2(-1144016215)
+                        valueList &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(PortEdit.Text) & CallerVerifier.GetString2(-1144016215)
                         If GridHelper.ValidateLookUpEdit(LocaleChoice, String.Empty, False, False) Then
                             valueList &= LocaleChoice.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                         Else
@@ -1256,8 +1256,8 @@ Partial Class BatchProcessForm
                 If _selectedIds.Count > 0 Then
                     oleTrans.Commit()
                     _savedIdsText = GridHelper.JoinIntegerList(_selectedIds, CallerVerifier.GetString2(-1144066343), True)
-                    GetCancelButton().Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968)) & CallerVerifier.GetString2(-1144118488) & _selectedIds.Count.ToString()
-                    GetCancelButton().Visible = True
+                    CancelBatchButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143170968)) & CallerVerifier.GetString2(-1144118488) & _selectedIds.Count.ToString()
+                    CancelBatchButton.Visible = True
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False) = 1 Then
                         commandSql = CallerVerifier.GetString2(-1143114379) & PrimaryChoice.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         Dim uploadFlag As Integer = DataAccess2.ExecuteScalarInt(commandSql)

@@ -798,6 +798,10 @@ Partial NotInheritable Class BatchProcessForm
         Me.OptionTabs.ResumeLayout(False)
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.AreaChoice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Controls.Add(DockedPanel(Me.AreaChoice))
     End Sub
 
     Friend WithEvents FirstTabPage As DevExpress.XtraTab.XtraTabPage

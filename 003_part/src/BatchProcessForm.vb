@@ -81,4 +81,5 @@ Partial Public NotInheritable Class BatchProcessForm
         If disposing AndAlso _components IsNot Nothing Then _components.Dispose()
         MyBase.Dispose(disposing)
     End Sub
+    Friend WithEvents AreaChoice As DevExpress.XtraEditors.LookUpEdit
 End Class

@@ -332,10 +332,10 @@ Public NotInheritable Class CodeEntryForm2
             End If
             Dim ic As New SoapDataClient(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481901), String.Empty)), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481906), String.Empty)), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481833), String.Empty)))
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481775), String.Empty).ToString().Length > 0 Then
-                ic.Endpoint = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481775), String.Empty))
+                ic.Endpoint(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481775), String.Empty)))
             End If
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481733), String.Empty).ToString().Length > 0 Then
-                ic.RequestTemplate = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481733), String.Empty))
+                ic.RequestTemplate(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481733), String.Empty)))
             End If
             Dim d As DataSet = ic.Fetch(nCode)
             If d Is Nothing Then

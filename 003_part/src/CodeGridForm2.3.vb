@@ -99,7 +99,7 @@ Partial Public NotInheritable Class CodeGridForm2
                 TextOne.EditValue = String.Empty
                 Me.TextOne.Tag = 0
                 TextFourteen.EditValue = 0.0
-                GetDataGrid().DataSource = Nothing
+                DataGrid2.DataSource = Nothing
             End If
         Catch
         End Try
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class CodeGridForm2
             End If
             Me._selectedName = CallerVerifier.GetString2(-1144101327)
             _dataTable = DataAccess.JoinNonEmpty(Me._queryName, Me._filterValue, Me._selectedName)
-            GetDataGrid().DataSource = DataAccess2.FillDataTable(_dataTable, CallerVerifier.GetString2(-1144099859))
+            DataGrid2.DataSource = DataAccess2.FillDataTable(_dataTable, CallerVerifier.GetString2(-1144099859))
             ApplyCodeValues()
             ' Footer summaries use 2 decimals, while the computed totals keep 8.
             GridHelper.AddFooterSummary(DataGridView, CallerVerifier.GetString2(-1144010416), String.Empty, 2)
@@ -227,13 +227,13 @@ Partial Public NotInheritable Class CodeGridForm2
             GridHelper.BindRepositoryLookUpFromFile(_lookUpEditor, CStr(_lookUpEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246483), String.Empty, False, 14)
             ' The editor is added to the grid's repository before it is assigned as a column
             ' editor.
-            Me.GetDataGrid().RepositoryItems.Add(_lookUpEditor)
+            Me.DataGrid2.RepositoryItems.Add(_lookUpEditor)
             ' If the named column is absent, the exception skips the search lookup setup below.
             Me.DataGridView.Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _lookUpEditor
 
             _searchLookUpEditor.Tag = CallerVerifier.GetString2(-1144889031) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144245995)
             GridHelper.BindSearchLookUpFromQuery(_searchLookUpEditor, _searchLookUpEditor.View, CStr(_searchLookUpEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
-            Me.GetDataGrid().RepositoryItems.Add(_searchLookUpEditor)
+            Me.DataGrid2.RepositoryItems.Add(_searchLookUpEditor)
             Me.DataGridView.Columns(CallerVerifier.GetString2(-1144853677)).ColumnEdit = _searchLookUpEditor
             ' The popup always shows the find panel and an auto-filter row, for searching long
             ' lists.

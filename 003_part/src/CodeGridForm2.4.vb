@@ -86,14 +86,14 @@ Partial Public NotInheritable Class CodeGridForm2
             Dim oTPHPHarian As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("lama_lembur")
             Dim oJamKerja As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("jam_kerja")
             Dim driverData As Decimal
-            GetDataGrid().BeginUpdate()
+            DataGrid2.BeginUpdate()
             For i = 0 To DataGridView.DataRowCount - 1
                 driverData = AppHelper.ParseRoundedDecimal(DataGridView.GetRowCellValue(i, oJamKerja), 8) * paraPersen
                 DataGridView.SetRowCellValue(i, oTPHPHarian, driverData)
             Next
         Catch ex As Exception
         Finally
-            GetDataGrid().EndUpdate()
+            DataGrid2.EndUpdate()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -106,21 +106,21 @@ Partial Public NotInheritable Class CodeGridForm2
             Dim oTPHPLembur As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("uang_lembur")
             Dim oLamaLembur As DevExpress.XtraGrid.Columns.GridColumn = DataGridView.Columns.ColumnByFieldName("id_pegawai")
             Dim driverData As Integer
-            GetDataGrid().BeginUpdate()
+            DataGrid2.BeginUpdate()
             For i = 0 To DataGridView.DataRowCount - 1
                 driverData = CInt(DataGridView.GetRowCellValue(i, oLamaLembur))
                 DataGridView.SetRowCellValue(i, oTPHPLembur, ExportHelper.ReadDecimalForId(driverData))
             Next
         Catch ex As Exception
         Finally
-            GetDataGrid().EndUpdate()
+            DataGrid2.EndUpdate()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
     Private Sub OnRateEditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            RecalculateAmounts(AppHelper.ParseRoundedDecimal(GetRateEdit().EditValue, 8))
+            RecalculateAmounts(AppHelper.ParseRoundedDecimal(SpinOne.EditValue, 8))
             CalculateSubtotals()
         Catch ex As Exception
         End Try
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class CodeGridForm2
     End Sub
 
     Private Sub OpenDetailsForFocusedRow(ByVal sender As Object, ByVal e As System.EventArgs)
-        If DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns("id_pegawai")) IsNot DBNull.Value Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns("id_pegawai"))), GetDataGrid(), String.Empty, Nothing, False, Nothing, DataGridView, Nothing, Nothing)
+        If DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns("id_pegawai")) IsNot DBNull.Value Then FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns("id_pegawai"))), DataGrid2, String.Empty, Nothing, False, Nothing, DataGridView, Nothing, Nothing)
     End Sub
 
     Private Sub OnDetailsClick(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class CodeGridForm2
 
     Private Sub OnGenerateCodeClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(LookupThree, String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(LookupThree, String.Empty, False, False) Then
                 LookupFour.EditValue = DataAccess2.ExecuteScalarInt("SELECT pegawai.nama FROM pegawai " + Replace(Convert.ToString(LookupThree.EditValue), "'", "''") + "'")
             Else : LookupFour.EditValue = 0
             End If
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class CodeGridForm2
     End Sub
 
     Private Sub OnShowLookupClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        If GridHelper.ValidateSearchLookUpEdit(LookupOne, String.Empty, False, False) Then FormLauncher.OpenGridEditor(Me, CInt(LookupOne.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateLookUpEdit(LookupOne, String.Empty, False, False) Then FormLauncher.OpenGridEditor(Me, CInt(LookupOne.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
     End Sub
 
 #End Region
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class CodeGridForm2
 
     Private Sub LoadLicenseState(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            DataAccess.BaseUrl = "file_" + Replace(GetDownloadIdEdit().EditValue.ToString, "'", "''") + ".xlsx"
+            DataAccess.BaseUrl = "file_" + Replace(DownloadIdEdit.EditValue.ToString, "'", "''") + ".xlsx"
             m_chck_download_file = CByte(DataAccess2.ExecuteScalarBool(DataAccess.BaseUrl))
         Catch ex As Exception
         End Try

@@ -18,16 +18,16 @@ Partial Public NotInheritable Class CodeGridForm2
         Try
             ValidateInput = False
 
-            If GridHelper.ValidateSearchLookUpEdit(LookupOne, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(LookupOne, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362874)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            If GridHelper.ValidateSearchLookUpEdit(LookupThree, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(LookupThree, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362429)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
 
-            If GridHelper.ValidateSearchLookUpEdit(LookupTwo, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(LookupTwo, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362522)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
@@ -37,11 +37,11 @@ Partial Public NotInheritable Class CodeGridForm2
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362597)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            If GridHelper.ValidateSearchLookUpEdit(LookupSix, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(LookupSix, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362158)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
-            If GridHelper.ValidateSearchLookUpEdit(LookupFive, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(LookupFive, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142362243)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Function
             End If
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class CodeGridForm2
 
     Private Sub HandleLookupOpen(sender As Object, e As EventArgs)
         ' The editor opens only when the first lookup holds a valid selection.
-        If GridHelper.ValidateSearchLookUpEdit(LookupOne, String.Empty, False, False) = True Then FormLauncher.OpenGridEditor(Me, CInt(LookupOne.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
+        If GridHelper.ValidateLookUpEdit(LookupOne, String.Empty, False, False) = True Then FormLauncher.OpenGridEditor(Me, CInt(LookupOne.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, Nothing)
     End Sub
 
     Private Sub HandleTagOpen(sender As Object, e As EventArgs)

@@ -863,6 +863,10 @@ Partial NotInheritable Class CodeGridForm2
         CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.DownloadIdEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.Controls.Add(DockedPanel(Me.DownloadIdEdit))
     End Sub
     Friend WithEvents GroupOne As DevExpress.XtraEditors.GroupControl
     Friend WithEvents LabelOne As DevExpress.XtraEditors.LabelControl
@@ -924,4 +928,5 @@ Partial NotInheritable Class CodeGridForm2
     Friend WithEvents ButtonFour As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ButtonFive As DevExpress.XtraEditors.SimpleButton
 
+    Friend WithEvents DownloadIdEdit As DevExpress.XtraEditors.TextEdit
 End Class

@@ -25,6 +25,7 @@ Partial Public NotInheritable Class CodeGridForm2
     Private _dataTable As String
     Private _filterValue As String
     Private _selectedName As String
+    Private _lookupText As String
     ''' <summary>
     ''' A class-level Dim is Private; each form instance gets its own ColumnLists.
     ''' </summary>

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ConfigurationForm2
     Friend WithEvents GetOptionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GetModeLookUp As DevExpress.XtraEditors.LookUpEdit
 
-    Private Sub OnCloseClicked(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnCloseClicked(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondaryItemButton.ItemClick
         Me.Close()
     End Sub
 
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class ConfigurationForm2
             End If
 
             ApplyControlTags()
-            LoadSettings()
+            LoadSettingsFromRegistry()
 
         Catch ex As Exception
             ' Any failure in the check or in loading is only shown as an alert, and the form stays

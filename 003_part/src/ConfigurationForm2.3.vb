@@ -118,9 +118,9 @@ Partial Class ConfigurationForm2
     ''' ProcessItemAction throws, that call is skipped and the exception is dropped with no message,
     ''' so the notice keeps its previous content.
     ''' </summary>
-    Private Sub HandleItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HandleItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrimaryItemButton.ItemClick
         Try
-            ProcessItemAction()
+            SaveSettingsToRegistry()
             ' This sits after the action so the notice is only touched once the action has
             ' returned without throwing.
             GridHelper.ShowWarningNotice(String.Empty)

@@ -33,14 +33,14 @@ Partial Public NotInheritable Class ConfigurationForm2
     End Sub
 
     ''' <summary>
-    ''' Same confirmation as the other grids, but deletes from LastGridView.
+    ''' Same confirmation as the other grids, but deletes from FourthGridView.
     ''' </summary>
     Private Sub ConfirmAndDeleteThirdOnKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
                 Return
             End If
-            GridHelper.DeleteSelectedRows2(LastGridView)
+            GridHelper.DeleteSelectedRows2(FourthGridView)
         End If
     End Sub
 End Class

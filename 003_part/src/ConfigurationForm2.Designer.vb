@@ -1718,6 +1718,19 @@ Partial Class ConfigurationForm2
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.NineteenthLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TwentiethLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.BE_FiscaleCodicePaese = New DevExpress.XtraEditors.LookUpEdit()
+        Me.BE_FiscalePartitaIva = New DevExpress.XtraEditors.LookUpEdit()
+        Me.be_fiscalesapurlgetinviofatturaazienda = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CHK_matcliINDIRIZZO_FATTURAZIONE = New DevExpress.XtraEditors.CheckEdit()
+        Me.SpinEditDPFCertificaVersioneTrattamento = New DevExpress.XtraEditors.SpinEdit()
+        Me.SPIN_FiscaleAliquotaiva = New DevExpress.XtraEditors.SpinEdit()
+        Me.Controls.Add(DockedPanel(Me.NineteenthLookUp, Me.TwentiethLookUp, Me.BE_FiscaleCodicePaese, Me.BE_FiscalePartitaIva,
+            Me.be_fiscalesapurlgetinviofatturaazienda, Me.CHK_matcliINDIRIZZO_FATTURAZIONE, Me.SpinEditDPFCertificaVersioneTrattamento,
+            Me.SPIN_FiscaleAliquotaiva))
     End Sub
 
 End Class

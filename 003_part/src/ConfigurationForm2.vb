@@ -86,4 +86,12 @@ Partial Public NotInheritable Class ConfigurationForm2
         MyBase.Dispose(disposing)
     End Sub
 
+    Friend WithEvents NineteenthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TwentiethLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BE_FiscaleCodicePaese As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BE_FiscalePartitaIva As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents be_fiscalesapurlgetinviofatturaazienda As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CHK_matcliINDIRIZZO_FATTURAZIONE As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SpinEditDPFCertificaVersioneTrattamento As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SPIN_FiscaleAliquotaiva As DevExpress.XtraEditors.SpinEdit
 End Class

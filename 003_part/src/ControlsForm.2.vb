@@ -820,6 +820,14 @@ Partial Public NotInheritable Class ControlsForm
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.BranchCheckedComboBoxEdit = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.BranchCheckedComboBoxEdit2 = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.BranchTitleTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.kas_tree = New DevExpress.XtraEditors.LookUpEdit()
+        Me.cari_tree = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Controls.Add(DockedPanel(Me.BranchCheckedComboBoxEdit, Me.BranchCheckedComboBoxEdit2, Me.BranchTitleTextEdit, Me.kas_tree, Me.cari_tree))
     End Sub
 
 #End Region

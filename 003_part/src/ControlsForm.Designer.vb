@@ -57,4 +57,9 @@ Partial Public NotInheritable Class ControlsForm
     Friend WithEvents GroupControl54 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label55 As Label
     Friend WithEvents SimpleButton56 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BranchCheckedComboBoxEdit As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents BranchCheckedComboBoxEdit2 As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents BranchTitleTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents kas_tree As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cari_tree As DevExpress.XtraEditors.LookUpEdit
 End Class
