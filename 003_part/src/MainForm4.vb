@@ -37,11 +37,11 @@ Partial Public NotInheritable Class MainForm4
         ' Each show flag sets the visibility of exactly one bar item, through the same
         ' Boolean-to-visibility mapping. The flag-to-item pairs are fixed here, so reordering the
         ' parameters changes which item each caller hides.
-        Me.FilterItem.Visibility = GridHelper.BoolToIndex(showFilter)
+        Me.GetFilterItem.Visibility = GridHelper.BoolToIndex(showFilter)
         Me.FirstCheckItem.Visibility = GridHelper.BoolToIndex(showprint)
         Me.FourthCheckItem.Visibility = GridHelper.BoolToIndex(ShowAutofmr)
         Me.SecondCheckItem.Visibility = GridHelper.BoolToIndex(showcopy)
-        Me.SearchItem.Visibility = GridHelper.BoolToIndex(Searchshow)
+        Me.GetSearchItem.Visibility = GridHelper.BoolToIndex(Searchshow)
         Me.SixthCheckItem.Visibility = GridHelper.BoolToIndex(showExport)
         Me.FifthCheckItem.Visibility = GridHelper.BoolToIndex(ShowReset)
         ' showSet alone decides whether more than one row or cell can be selected at once.

@@ -64,59 +64,59 @@ Partial Public NotInheritable Class MainForm8
             ' Printer names are fetched once and the same list is shared by all eight printer
             ' combos.
             Dim exprAdaugate As List(Of String) = AppHelper.GetPrinterNamesWithExtras(True, True)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit05(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo2(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo3(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo4(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo5(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo6(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo7(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo8(), exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(ComboBoxEdit05, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo2, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo3, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo4, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo5, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo6, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo7, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo8, exprAdaugate, True, 12, False)
 
-            GetLookUpEdit33().Tag = CallerVerifier.GetString2(-1143367419)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit33(), CStr(GetLookUpEdit33().Tag), CallerVerifier.GetString2(-1144427983), CallerVerifier.GetString2(-1144861573), String.Empty, False, 12)
+            LookUpEdit33.Tag = CallerVerifier.GetString2(-1143367419)
+            GridHelper.BindLookUpFromFile(LookUpEdit33, CStr(LookUpEdit33.Tag), CallerVerifier.GetString2(-1144427983), CallerVerifier.GetString2(-1144861573), String.Empty, False, 12)
 
-            GetLookUpEdit41().Tag = CallerVerifier.GetString2(-1143367034) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), String.Empty, False) & CallerVerifier.GetString2(-1144254220)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit41(), CStr(GetLookUpEdit41().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, False, 12)
+            LookUpEdit41.Tag = CallerVerifier.GetString2(-1143367034) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), String.Empty, False) & CallerVerifier.GetString2(-1144254220)
+            GridHelper.BindLookUpFromFile(LookUpEdit41, CStr(LookUpEdit41.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, False, 12)
             ' Uses the export folder name at the time of this call. If that changes later, the
             ' list is not rebound.
-            GetLookUpEdit48().Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit48(), CStr(GetLookUpEdit48().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            LookUpEdit48.Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(LookUpEdit48, CStr(LookUpEdit48.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
-            GetLookUpEdit55().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366833)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit55(), CStr(GetLookUpEdit55().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
+            LookUpEdit55.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366833)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookUpEdit55, CStr(LookUpEdit55.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
             ' Same pieces as LookUpEdit55 minus its last joined segment. Both bind with the same
             ' trailing argument.
-            GetLookUpEdit54().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit54(), CStr(GetLookUpEdit54().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
-            GetAmountLookUp().Tag = CallerVerifier.GetString2(-1143398665) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143398406), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1143398449)
-            GridHelper.BindLookUpFromFile(GetAmountLookUp(), CStr(GetAmountLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143398514), CallerVerifier.GetString2(-1143398555), False, 12)
+            LookUpEdit54.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookUpEdit54, CStr(LookUpEdit54.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
+            AmountLookUp.Tag = CallerVerifier.GetString2(-1143398665) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143398406), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1143398449)
+            GridHelper.BindLookUpFromFile(AmountLookUp, CStr(AmountLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143398514), CallerVerifier.GetString2(-1143398555), False, 12)
             ' Same query text and bind arguments as LookUpEdit48.
-            GetLookUpEdit59().Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit59(), CStr(GetLookUpEdit59().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            LookUpEdit59.Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(LookUpEdit59, CStr(LookUpEdit59.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
-            GetLookUpEdit65().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353310)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366854)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366409)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366526)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366621)) & CallerVerifier.GetString2(-1144288047) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366206)) & CallerVerifier.GetString2(-1144288146) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366301)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit65(), CStr(GetLookUpEdit65().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            LookUpEdit65.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353310)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366854)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366409)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366526)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366621)) & CallerVerifier.GetString2(-1144288047) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366206)) & CallerVerifier.GetString2(-1144288146) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366301)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookUpEdit65, CStr(LookUpEdit65.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            GetEndLookUp().Tag = CallerVerifier.GetString2(-1143352597) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144391120), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(GetEndLookUp(), CStr(GetEndLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352750), False, 12)
-            GetSecondEndLookUp().Tag = CallerVerifier.GetString2(-1143352783) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(GetSecondEndLookUp(), CStr(GetSecondEndLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
-            GetLinkedLookUp().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902446)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902473)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902624)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366384)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLinkedLookUp(), CStr(GetLinkedLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            EndLookUp.Tag = CallerVerifier.GetString2(-1143352597) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144391120), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(EndLookUp, CStr(EndLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352750), False, 12)
+            SecondEndLookUp.Tag = CallerVerifier.GetString2(-1143352783) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(SecondEndLookUp, CStr(SecondEndLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
+            LinkedLookUp.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902446)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902473)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902624)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366384)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LinkedLookUp, CStr(LinkedLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            GetPurchaseLookUp().Tag = CallerVerifier.GetString2(-1144900569)
-            GridHelper.BindLookUpFromFile(GetPurchaseLookUp(), CStr(GetPurchaseLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144023773), String.Empty, False, 12)
+            PurchaseLookUp.Tag = CallerVerifier.GetString2(-1144900569)
+            GridHelper.BindLookUpFromFile(PurchaseLookUp, CStr(PurchaseLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144023773), String.Empty, False, 12)
 
-            GetSummaryLookUp().Tag = CallerVerifier.GetString2(-1143365955)
-            GridHelper.BindLookUpFromFile(GetSummaryLookUp(), CStr(GetSummaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            SummaryLookUp.Tag = CallerVerifier.GetString2(-1143365955)
+            GridHelper.BindLookUpFromFile(SummaryLookUp, CStr(SummaryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
             dateLookup.Tag = CallerVerifier.GetString2(-1144900295) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1143365661)
             GridHelper.BindLookUpFromFile(dateLookup, CStr(dateLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
 
             ' Items are appended, not replaced. Calling this method twice would list each unit
             ' twice.
-            GetUnitCombo().Properties.Items.Add(CallerVerifier.GetString2(-1144103728))
-            GetUnitCombo().Properties.Items.Add(CallerVerifier.GetString2(-1144104243))
+            UnitCombo.Properties.Items.Add(CallerVerifier.GetString2(-1144103728))
+            UnitCombo.Properties.Items.Add(CallerVerifier.GetString2(-1144104243))
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460569) & ex.Message.ToString, 10000)
@@ -146,8 +146,8 @@ Partial Public NotInheritable Class MainForm8
 
             EmailTextBox.EditValue = 0
 
-            GetActiveCheck1().EditValue = True
-            GetActiveCheck2().EditValue = False
+            ActiveCheck1.EditValue = True
+            ActiveCheck2.EditValue = False
 
             ' Status defaults to the row keyed 1, not 0 as the other lookups do.
             StatusLookUp.EditValue = 1
@@ -158,101 +158,101 @@ Partial Public NotInheritable Class MainForm8
             ProductSearch.EditValue = DBNull.Value
 
             ChannelLookUp.EditValue = DBNull.Value
-            GetLookUpEdit59().EditValue = DBNull.Value
+            LookUpEdit59.EditValue = DBNull.Value
             TimeZoneLookUp.EditValue = 0
 
-            GetMemoEdit51().Text = String.Empty
+            MemoEdit51.Text = String.Empty
 
-            GetAmountLookUp().EditValue = DBNull.Value
+            AmountLookUp.EditValue = DBNull.Value
 
-            GetCheckEdit03().Checked = False
+            CheckEdit03.Checked = False
             ConfirmCheck.Checked = False
-            GetOptionCheck01().Checked = False
+            OptionCheck01.Checked = False
 
-            GetTextEdit01().Text = String.Empty
+            TextEdit01.Text = String.Empty
 
             checkEdit11.Checked = False
-            GetComboBoxEdit05().EditValue = String.Empty
-            GetTextEdit07().EditValue = String.Empty
+            ComboBoxEdit05.EditValue = String.Empty
+            TextEdit07.EditValue = String.Empty
 
             checkEdit10.Checked = False
-            GetSpinEdit26().EditValue = 1
+            SpinEdit26.EditValue = 1
             textEdit25.EditValue = String.Empty
-            GetFieldText01().EditValue = String.Empty
+            FieldText01.EditValue = String.Empty
             textEdit21.EditValue = String.Empty
-            GetFieldText02().EditValue = String.Empty
+            FieldText02.EditValue = String.Empty
             textEdit17.EditValue = String.Empty
             textEdit15.EditValue = String.Empty
             textEdit13.EditValue = String.Empty
-            GetPrinterCombo2().EditValue = String.Empty
-            GetPrinterCombo3().EditValue = String.Empty
-            GetPrinterCombo4().EditValue = String.Empty
-            GetPrinterCombo5().EditValue = String.Empty
-            GetPrinterCombo6().EditValue = String.Empty
-            GetPrinterCombo7().EditValue = String.Empty
-            GetPrinterCombo8().EditValue = String.Empty
-            GetFieldText03().EditValue = String.Empty
-            GetTextEdit74().EditValue = String.Empty
-            GetTextEdit73().EditValue = String.Empty
-            GetFieldText04().EditValue = String.Empty
-            GetTextEdit71().EditValue = String.Empty
-            GetTextEdit70().EditValue = String.Empty
-            GetTextEdit69().EditValue = String.Empty
+            PrinterCombo2.EditValue = String.Empty
+            PrinterCombo3.EditValue = String.Empty
+            PrinterCombo4.EditValue = String.Empty
+            PrinterCombo5.EditValue = String.Empty
+            PrinterCombo6.EditValue = String.Empty
+            PrinterCombo7.EditValue = String.Empty
+            PrinterCombo8.EditValue = String.Empty
+            FieldText03.EditValue = String.Empty
+            TextEdit74.EditValue = String.Empty
+            TextEdit73.EditValue = String.Empty
+            FieldText04.EditValue = String.Empty
+            TextEdit71.EditValue = String.Empty
+            TextEdit70.EditValue = String.Empty
+            TextEdit69.EditValue = String.Empty
 
-            GetLookUpEdit33().EditValue = 0
+            LookUpEdit33.EditValue = 0
 
             textEdit37.Text = String.Empty
             textEdit31.Text = String.Empty
 
             checkEdit35.Checked = False
-            GetCheckEdit34().Checked = False
+            CheckEdit34.Checked = False
 
-            GetLookUpEdit55().EditValue = 0
-            GetLookUpEdit54().EditValue = 0
+            LookUpEdit55.EditValue = 0
+            LookUpEdit54.EditValue = 0
             ' Defaults to 30, not empty, so the field always starts with a number.
-            GetTextEdit46().EditValue = 30
+            TextEdit46.EditValue = 30
 
-            GetLookUpEdit48().EditValue = DBNull.Value
-            GetLookUpEdit41().EditValue = DBNull.Value
+            LookUpEdit48.EditValue = DBNull.Value
+            LookUpEdit41.EditValue = DBNull.Value
 
-            GetOptionCheck02().Checked = False
-            GetOptionCheck03().Checked = False
+            OptionCheck02.Checked = False
+            OptionCheck03.Checked = False
 
-            GetOptionCheck04().Checked = False
-            GetOptionCheck05().Checked = False
-            GetOptionCheck06().Checked = False
-            GetOptionCheck07().Checked = False
-            GetOptionCheck08().Checked = False
+            OptionCheck04.Checked = False
+            OptionCheck05.Checked = False
+            OptionCheck06.Checked = False
+            OptionCheck07.Checked = False
+            OptionCheck08.Checked = False
 
-            GetFieldText05().EditValue = String.Empty
-            GetFieldText06().EditValue = String.Empty
-            GetFieldText07().EditValue = String.Empty
-            GetFieldText08().EditValue = String.Empty
-            GetFieldText09().EditValue = String.Empty
-            GetFieldText10().EditValue = String.Empty
-            GetFieldText11().EditValue = String.Empty
+            FieldText05.EditValue = String.Empty
+            FieldText06.EditValue = String.Empty
+            FieldText07.EditValue = String.Empty
+            FieldText08.EditValue = String.Empty
+            FieldText09.EditValue = String.Empty
+            FieldText10.EditValue = String.Empty
+            FieldText11.EditValue = String.Empty
 
-            GetOptionCheck09().Checked = False
-            GetCheckEdit61().Checked = False
-            GetLookUpEdit65().EditValue = 0
-            GetFieldText12().Text = String.Empty
+            OptionCheck09.Checked = False
+            CheckEdit61.Checked = False
+            LookUpEdit65.EditValue = 0
+            FieldText12.Text = String.Empty
 
-            GetOptionCheck10().Checked = False
-            GetOptionCheck11().Checked = False
-            GetOptionCheck12().Checked = False
-            GetSecondCheck().Checked = False
+            OptionCheck10.Checked = False
+            OptionCheck11.Checked = False
+            OptionCheck12.Checked = False
+            SecondCheck.Checked = False
 
-            GetOptionCheck13().Checked = False
+            OptionCheck13.Checked = False
 
             ' GetChangedCheck is not reset in this method. The enabled state follows whatever that
             ' box already holds.
             SetOptionControlsEnabled(ChangedCheck.Checked)
 
-            GetEndLookUp().EditValue = DBNull.Value
-            GetSecondEndLookUp().EditValue = DBNull.Value
+            EndLookUp.EditValue = DBNull.Value
+            SecondEndLookUp.EditValue = DBNull.Value
 
-            GetOptionCheck13().Checked = False
-            GetThirdCheck().Checked = False
+            OptionCheck13.Checked = False
+            ThirdCheck.Checked = False
 
             nameText.EditValue = String.Empty
 

@@ -43,9 +43,9 @@ Partial Public NotInheritable Class MainForm8
             entegrasyon = JsonConvert.DeserializeObject(Of InvoiceModels.MarkingOptions)(commentMemo.Text)
             If Not entegrasyon Is Nothing Then
                 ActiveCheck.Checked = entegrasyon.AD_IfNotQrCodeNotPrint
-                GetUnitCombo().Text = entegrasyon.Par_InvoiceTypeCode
-                GetPriorityCombo().Text = entegrasyon.singingauthor
-                GetReverseDeliveryCheck().Checked = entegrasyon.reverseDeliveryNote
+                UnitCombo.Text = entegrasyon.Par_InvoiceTypeCode
+                PriorityCombo.Text = entegrasyon.singingauthor
+                ReverseDeliveryCheck.Checked = entegrasyon.reverseDeliveryNote
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143578425) & ex.Message.ToString, 10000)
@@ -59,9 +59,9 @@ Partial Public NotInheritable Class MainForm8
         Try
             Dim entegrasyon As New InvoiceModels.MarkingOptions
             entegrasyon.AD_IfNotQrCodeNotPrint = ActiveCheck.Checked
-            entegrasyon.Par_InvoiceTypeCode = GetUnitCombo().Text
-            entegrasyon.singingauthor = GetPriorityCombo().Text
-            entegrasyon.reverseDeliveryNote = GetReverseDeliveryCheck().Checked
+            entegrasyon.Par_InvoiceTypeCode = UnitCombo.Text
+            entegrasyon.singingauthor = PriorityCombo.Text
+            entegrasyon.reverseDeliveryNote = ReverseDeliveryCheck.Checked
             commentMemo.Text = JsonConvert.SerializeObject(entegrasyon)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143578413) & ex.Message.ToString, 10000)
@@ -77,13 +77,13 @@ Partial Public NotInheritable Class MainForm8
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143578449) & __recordId.ToString & CallerVerifier.GetString2(-1143577874)
             __linkedItemCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             If __linkedItemCount > 0 Then
-                GetLinkedItemsControl1().Visible = True
-                GetLinkedItemsControl2().Visible = True
-                GetLinkedItemsControl3().Visible = True
+                LinkedItemsControl1.Visible = True
+                LinkedItemsControl2.Visible = True
+                LinkedItemsControl3.Visible = True
             Else
-                GetLinkedItemsControl1().Visible = False
-                GetLinkedItemsControl2().Visible = False
-                GetLinkedItemsControl3().Visible = False
+                LinkedItemsControl1.Visible = False
+                LinkedItemsControl2.Visible = False
+                LinkedItemsControl3.Visible = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class MainForm8
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143351808)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                 Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetLookUpEdit65(), String.Empty, False, True) Then
+            If Not GridHelper.ValidateLookUpEdit(LookUpEdit65, String.Empty, False, True) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143351367)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                 Return False
             End If
@@ -145,8 +145,8 @@ Partial Public NotInheritable Class MainForm8
             End If
             ' A value of 0 checks the first group of options. Any other value instead requires
             ' TextEdit37, and also TextEdit31 when CheckEdit34 is ticked.
-            If GetLookUpEdit33().EditValue = 0 Then
-                If GetCheckEdit03().Checked Then
+            If LookUpEdit33.EditValue = 0 Then
+                If CheckEdit03.Checked Then
                     ' When CheckEdit03 is ticked, at least one of CheckEdit10 and CheckEdit11 must
                     ' also be ticked.
                     If Not checkEdit10.Checked And Not checkEdit11.Checked Then
@@ -155,18 +155,18 @@ Partial Public NotInheritable Class MainForm8
                     End If
                     ' The spin value may not be more than the count of filled fields in a row. A
                     ' value of 3 with only two filled fields is rejected.
-                    If checkEdit10.Checked And GetSpinEdit26().EditValue > FirstEmptyFieldIndex() Then
-                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143351472)), GetSpinEdit26().EditValue), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
+                    If checkEdit10.Checked And SpinEdit26.EditValue > FirstEmptyFieldIndex() Then
+                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143351472)), SpinEdit26.EditValue), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                         Return False
                     End If
-                    If checkEdit11.Checked And GetTextEdit07().Text.Length = 0 Then
+                    If checkEdit11.Checked And TextEdit07.Text.Length = 0 Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143351157)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                         Return False
                     End If
                 End If
             Else
                 If Not AppHelper.ValidateRequiredTextBox(textEdit37, TranslationModule.Translate(CallerVerifier.GetString2(-1143577113))) Then Return False
-                If textEdit31.Text.Length = 0 And GetCheckEdit34().Checked Then
+                If textEdit31.Text.Length = 0 And CheckEdit34.Checked Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143577176)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
                     Return False
                 End If
@@ -178,11 +178,11 @@ Partial Public NotInheritable Class MainForm8
 
 
     End Function
-    Private Sub ExecuteMainAction(sender As Object, e As ItemClickEventArgs)
+    Private Sub ExecuteMainAction(sender As Object, e As ItemClickEventArgs) Handles SaveButton2.ItemClick
         Try
             ' Disabled to block a second click while the save runs. The Finally below turns it
             ' back on, even after the early Returns and after an exception.
-            GetSaveButton2().Enabled = False
+            SaveButton2.Enabled = False
             If Not ValidateInput() Then Return
             ' Runs only after validation passes and before the SQL is built. This way the memo
             ' holds the current option values when the controls are read.
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class MainForm8
                         DataAccess2.BindGridFromCode(__masterGrid, __masterCode)
                         GridHelper.FocusRowByValue(__masterGridView, CStr(kimlik), __keyFieldName)
                     End If
-                    GetSaveButton2().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
+                    SaveButton2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
                 End If
             Else
                 __sqlText = DataAccess2.BuildUpdateSql(Me, __tableName, _selectorCode, __columnLists, __controls, __recordId, Nothing, Nothing, String.Empty, False, String.Empty)
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class MainForm8
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            GetSaveButton2().Enabled = True
+            SaveButton2.Enabled = True
         End Try
     End Sub
     Private Sub OnFindFirstClick(sender As Object, e As ItemClickEventArgs)
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class MainForm8
             LoadView(__foundRowId)
         End If
     End Sub
-    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub OnCloseClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ExitButton.ItemClick
         Me.Close()
     End Sub
 
@@ -291,7 +291,7 @@ Partial Public NotInheritable Class MainForm8
         End If
     End Function
     Private Sub TrimFilterText(sender As Object, e As EventArgs)
-        GetTextEdit01().Text = AppHelper.BrowseForExistingFile(GetTextEdit01().Text, False, String.Empty)
+        TextEdit01.Text = AppHelper.BrowseForExistingFile(TextEdit01.Text, False, String.Empty)
     End Sub
     Private Sub OnOpenLinkedItemsClick(sender As Object, e As ItemClickEventArgs)
         Try
@@ -301,7 +301,7 @@ Partial Public NotInheritable Class MainForm8
                 Exit Sub
             End If
             ' ActiveCheck2 must be ticked before the linked-item form opens.
-            If GetActiveCheck2().Checked = False Then
+            If ActiveCheck2.Checked = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143365445)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk)
                 Exit Sub
             End If
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class MainForm8
         End Try
     End Sub
     Private Sub TrimSecondFilterText(sender As Object, e As EventArgs)
-        GetTextEdit07().Text = AppHelper.BrowseForExistingFile(GetTextEdit07().Text, False, String.Empty)
+        TextEdit07.Text = AppHelper.BrowseForExistingFile(TextEdit07.Text, False, String.Empty)
     End Sub
     Private Sub OnCheckedChangedRefresh(sender As Object, e As EventArgs)
         UpdateDependentControlsEnabled()
@@ -338,8 +338,8 @@ Partial Public NotInheritable Class MainForm8
     ''' </summary>
     Private Sub UpdateDependentControlsEnabled()
         Try
-            GetGroupControl68().Enabled = checkEdit10.Checked
-            GetGroupControl04().Enabled = checkEdit11.Checked
+            GroupControl68.Enabled = checkEdit10.Checked
+            GroupControl04.Enabled = checkEdit11.Checked
         Catch
         End Try
     End Sub
@@ -350,14 +350,14 @@ Partial Public NotInheritable Class MainForm8
     ''' </summary>
     Private Sub UpdateGroupEnabledState(sender As Object, e As EventArgs)
         Try
-            If GetLookUpEdit33().EditValue = 0 Then
+            If LookUpEdit33.EditValue = 0 Then
                 GridGroup.Enabled = True
-                GetGroupControl68().Enabled = True
-                GetGroupControl04().Enabled = True
+                GroupControl68.Enabled = True
+                GroupControl04.Enabled = True
             Else
                 GridGroup.Enabled = False
-                GetGroupControl68().Enabled = False
-                GetGroupControl04().Enabled = False
+                GroupControl68.Enabled = False
+                GroupControl04.Enabled = False
             End If
         Catch
         End Try
@@ -409,13 +409,13 @@ Partial Public NotInheritable Class MainForm8
             End If
             ' Print preview needs a saved record and a non-zero LookUpEdit33. The count passed to
             ' the form is read with that lookup value.
-            If GetLookUpEdit33().EditValue = 0 Then
+            If LookUpEdit33.EditValue = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143575630)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk)
                 Exit Sub
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144862180)) Then
                 Dim frm As GridEditorForm10
-                Dim fiyatSayisi As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143575721) & CLng(GetLookUpEdit33().EditValue).ToString & CallerVerifier.GetString2(-1144100262))
+                Dim fiyatSayisi As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1143575721) & CLng(LookUpEdit33.EditValue).ToString & CallerVerifier.GetString2(-1144100262))
                 frm = New GridEditorForm10(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, __recordId, fiyatSayisi, Nothing)
                 Me.AddOwnedForm(frm)
                 frm.Show()
@@ -433,7 +433,7 @@ Partial Public NotInheritable Class MainForm8
     ''' Both option controls are enabled or disabled together.
     ''' </summary>
     Private Sub SetOptionControlsEnabled(ByVal bul As Boolean)
-        GetChangedOptionEdit().Enabled = bul
+        ChangedOptionEdit.Enabled = bul
         ReadOnlyCheck.Enabled = bul
     End Sub
     Private Sub ValidateItemChanging(sender As Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs)
@@ -458,25 +458,25 @@ Partial Public NotInheritable Class MainForm8
         End Try
     End Sub
     Private Sub FormatFirstField(sender As Object, e As EventArgs)
-        GetTextEdit75().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit75().Text)
+        TextEdit75.Text = AppHelper.BrowseForFolderUntilValid(TextEdit75.Text)
     End Sub
     Private Sub FormatSecondField(sender As Object, e As EventArgs)
-        GetTextEdit74().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit74().Text)
+        TextEdit74.Text = AppHelper.BrowseForFolderUntilValid(TextEdit74.Text)
     End Sub
     Private Sub FormatThirdField(sender As Object, e As EventArgs)
-        GetTextEdit73().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit73().Text)
+        TextEdit73.Text = AppHelper.BrowseForFolderUntilValid(TextEdit73.Text)
     End Sub
     Private Sub FormatFourthField(sender As Object, e As EventArgs)
-        GetTextEdit72().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit72().Text)
+        TextEdit72.Text = AppHelper.BrowseForFolderUntilValid(TextEdit72.Text)
     End Sub
     Private Sub FormatFifthField(sender As Object, e As EventArgs)
-        GetTextEdit71().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit71().Text)
+        TextEdit71.Text = AppHelper.BrowseForFolderUntilValid(TextEdit71.Text)
     End Sub
     Private Sub FormatSixthField(sender As Object, e As EventArgs)
-        GetTextEdit70().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit70().Text)
+        TextEdit70.Text = AppHelper.BrowseForFolderUntilValid(TextEdit70.Text)
     End Sub
     Private Sub FormatSeventhField(sender As Object, e As EventArgs)
-        GetTextEdit69().Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit69().Text)
+        TextEdit69.Text = AppHelper.BrowseForFolderUntilValid(TextEdit69.Text)
     End Sub
     Private Sub ShowHelpMessage(sender As Object, e As EventArgs)
         Dim ml As String = TranslationModule.Translate(CallerVerifier.GetString2(-1143365101)) & CallerVerifier.GetString2(-1144108132)
@@ -516,31 +516,31 @@ Partial Public NotInheritable Class MainForm8
     End Sub
 
     Private Sub TrimFieldOne(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit1().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit1().Text, False, String.Empty)
+        FilePathEdit1.Text = AppHelper.BrowseForExistingFile(FilePathEdit1.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimFieldTwo(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit2().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit2().Text, False, String.Empty)
+        FilePathEdit2.Text = AppHelper.BrowseForExistingFile(FilePathEdit2.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimFieldThree(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit3().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit3().Text, False, String.Empty)
+        FilePathEdit3.Text = AppHelper.BrowseForExistingFile(FilePathEdit3.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimFieldFour(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit4().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit4().Text, False, String.Empty)
+        FilePathEdit4.Text = AppHelper.BrowseForExistingFile(FilePathEdit4.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimFieldFive(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit5().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit5().Text, False, String.Empty)
+        FilePathEdit5.Text = AppHelper.BrowseForExistingFile(FilePathEdit5.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimFieldSix(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit6().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit6().Text, False, String.Empty)
+        FilePathEdit6.Text = AppHelper.BrowseForExistingFile(FilePathEdit6.Text, False, String.Empty)
     End Sub
 
     Private Sub TrimFieldSeven(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetFilePathEdit7().Text = AppHelper.BrowseForExistingFile(GetFilePathEdit7().Text, False, String.Empty)
+        FilePathEdit7.Text = AppHelper.BrowseForExistingFile(FilePathEdit7.Text, False, String.Empty)
     End Sub
 
 End Class

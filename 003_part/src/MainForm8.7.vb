@@ -7,9 +7,9 @@ Partial Public Class MainForm8
             ' form is loaded.
             If Not isLoaded Then Exit Sub
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144897598), False) = 1 Then
-                If GridHelper.ValidateLookUpEdit(GetRecordLookUp(), String.Empty, False, False) Then
+                If GridHelper.ValidateLookUpEdit(RecordLookUp, String.Empty, False, False) Then
                     Dim filter As String
-                    Dim columnValue As String = CStr(GetRecordLookUp().GetColumnValue(CallerVerifier.GetString2(-1144246835)))
+                    Dim columnValue As String = CStr(RecordLookUp.GetColumnValue(CallerVerifier.GetString2(-1144246835)))
                     filter = String.Empty
                     ' An empty column value leaves the item lookup's tag and data as they were.
                     If columnValue.Length > 0 Then
@@ -21,8 +21,8 @@ Partial Public Class MainForm8
                         End If
                         ' The query text is kept in the item lookup's Tag, and the next line binds
                         ' from that Tag, so it has to be set first.
-                        GetItemLookUp().Tag = CallerVerifier.GetString2(-1143352783) + filter + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & String.Empty
-                        GridHelper.BindLookUpFromFile(GetItemLookUp(), CStr(GetItemLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
+                        ItemLookUp.Tag = CallerVerifier.GetString2(-1143352783) + filter + CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & String.Empty
+                        GridHelper.BindLookUpFromFile(ItemLookUp, CStr(ItemLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
                     End If
                 End If
             End If
@@ -50,13 +50,13 @@ Partial Public Class MainForm8
         AppHost.AppHost.SecondaryWindow().Show(Me)
     End Sub
     Private Sub CopyCaptionText(sender As Object, e As EventArgs)
-        AppHelper.OpenDirectoryOfFile(GetTextEdit01().Text)
+        AppHelper.OpenDirectoryOfFile(TextEdit01.Text)
     End Sub
     Private Sub ToggleEnabledOnValue(sender As Object, e As EventArgs)
         Try
             ' Only mode 4 enables the date lookup. Any other value disables it, and if reading it
             ' throws, the state is left unchanged.
-            If GetModeEdit().EditValue = 4 Then
+            If ModeEdit.EditValue = 4 Then
                 dateLookup.Enabled = True
             Else
                 dateLookup.Enabled = False
@@ -77,8 +77,8 @@ Partial Public Class MainForm8
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144877838)) Then Exit Sub
             ' An empty or non-numeric selection becomes -1 and is passed as the text "-1".
-            Dim recordId As Integer = DataAccess2.ToIntOrDefault(GetRecordLookUp().EditValue, -1)
-            Dim editor As LookupSelectionForm = New LookupSelectionForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(recordId), True, True, True, GetRecordLookUp())
+            Dim recordId As Integer = DataAccess2.ToIntOrDefault(RecordLookUp.EditValue, -1)
+            Dim editor As LookupSelectionForm = New LookupSelectionForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(recordId), True, True, True, RecordLookUp)
             Me.AddOwnedForm(editor)
             editor.Show()
         Catch ex As Exception
@@ -87,8 +87,8 @@ Partial Public Class MainForm8
     Private Sub OpenItemEditor(sender As Object, e As EventArgs)
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880448)) Then Exit Sub
-            Dim itemId As Integer = DataAccess2.ToIntOrDefault(GetItemLookUp().EditValue, -1)
-            Dim editor As LookUpGridForm = New LookUpGridForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(itemId), True, True, True, GetItemLookUp())
+            Dim itemId As Integer = DataAccess2.ToIntOrDefault(ItemLookUp.EditValue, -1)
+            Dim editor As LookUpGridForm = New LookUpGridForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(itemId), True, True, True, ItemLookUp)
             Me.AddOwnedForm(editor)
             editor.Show()
         Catch ex As Exception
