@@ -12,6 +12,11 @@ Partial Public NotInheritable Class MainForm4
     Private CheckedRowCount As Integer
     Public xGrids As Boolean = False
     Private sbjDesigns As String
+    ''' <summary>
+    ''' Set by the batch form this list opens (BatchProcessForm3, BatchSelectForm) around its reloads of
+    ''' the list. No code of this form reads them.
+    ''' </summary>
+    Public IsReloading, KeepSelectedRow, SuppressBulkPaint, axpd, bCallFromSisaCostumStok As Boolean
 
     ''' <summary>
     ''' All parameters are optional. A caller passing none gets every listed item visible,
