@@ -45,8 +45,8 @@ Partial Public NotInheritable Class MainForm2
                         GridHelper.ShowAlertIfEnabled(CallerVerifier.GetString2(-1143024134), 4000)
                     End If
                 Else
-                    ServiceRegistry.GetSlot34().CurrentRecordId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
-                    ServiceRegistry.GetSlot34().LoadCurrentRecord()
+                    ServiceRegistry.GetSlot34().ProductId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
+                    ServiceRegistry.GetSlot34().LoadItems()
                 End If
             End If
         End Try

@@ -216,8 +216,8 @@ Partial Public NotInheritable Class MainForm2
                     M.Show()
                 End If
             Else
-                ' SelectedId is set before LoadItems so the reload uses the currently focused row.
-                ServiceRegistry.GetSlot34().SelectedId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
+                ' ProductId is set before LoadItems so the reload uses the currently focused row.
+                ServiceRegistry.GetSlot34().ProductId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
                 ServiceRegistry.GetSlot34().LoadItems()
             End If
         Catch

@@ -283,9 +283,9 @@ Public Class NumberEntryForm
 
 
                         Case 8
-                            ServiceRegistry.GetSlot39().blph(sourceButton, amount)
-                            ServiceRegistry.GetSlot39().blph(sourceButton)
-                            ServiceRegistry.GetSlot39().blpp()
+                            ServiceRegistry.GetSlot39().SetButtonCount(sourceButton, amount)
+                            ServiceRegistry.GetSlot39().ApplyButtonState(sourceButton)
+                            ServiceRegistry.GetSlot39().UpdateTotals()
 
 
                         Case 9
@@ -297,9 +297,9 @@ Public Class NumberEntryForm
 
                         Case 11
 
-                            ServiceRegistry.GetSlot103().pqq(sourceButton, amount)
-                            ServiceRegistry.GetSlot103().pqq(sourceButton)
-                            ServiceRegistry.GetSlot103().pqw()
+                            ServiceRegistry.GetSlot103().SetItemCount(sourceButton, amount)
+                            ServiceRegistry.GetSlot103().ApplyButtonStyle(sourceButton)
+                            ServiceRegistry.GetSlot103().UpdateTotal()
 
                     End Select
                 Catch ex As Exception
