@@ -74,7 +74,7 @@ Partial Public NotInheritable Class DataBrowserForm
                 If result = DialogResult.Yes Then
                     ' A record that fails validation keeps the form open so the user can correct
                     ' it.
-                    If Not ValidateRecord() Then
+                    If Not ValidateRequiredFields() Then
                         e.Cancel = True
                         Return
                     End If
@@ -100,14 +100,14 @@ Partial Public NotInheritable Class DataBrowserForm
             End If
             If Not MainMenuHelper.IsFeatureAllowed(8, CallerVerifier.GetString2(-1144247524)) Then
                 FeatureBarItem.Visibility = BarItemVisibility.Never
-                If IsCompactMode Then
+                If _compactMode Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(8) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     _boolFlag5 = True
                     Me.Close()
                 End If
             End If
             Me.Cursor = Cursors.WaitCursor
-            _reportOptions = DataAccess2.GetTableSchema(RecordKey)
+            _reportOptions = DataAccess2.GetTableSchema(_keyText)
             If _reportOptions.ColumnNames Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 ' Marks the form as saved so the close that follows raises no save prompt.
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class DataBrowserForm
             FormLauncher.RestoreFormBounds(Me, 1110S, 620S)
             ' Runs after RestoreFormBounds so the owner offset replaces the restored position, 30
             ' pixels right and down from the owner.
-            If HasOwnerForm Then
+            If _hasOwnerForm Then
                 Me.Left = _owner.Left + 30
                 Me.Top = _owner.Top + 30
             End If
@@ -136,8 +136,8 @@ Partial Public NotInheritable Class DataBrowserForm
             _fieldNames = DataAccess.CreateBlankStrings(_controlList.Count)
             _itemList1 = DataAccess.CreateBlankStrings(_controlList.Count)
             _fieldValues = DataAccess.CreateBlankStrings(_controlList.Count)
-            RecordSource = SqlClauseBuilder.BuildArrayValueList(RecordKey, _reportOptions.ColumnNames, True)
-            If IsCompactMode Then
+            _sourceText = SqlClauseBuilder.BuildArrayValueList(_keyText, _reportOptions.ColumnNames, True)
+            If _compactMode Then
                 Me.Text = CallerVerifier.GetString2(-1144464016)
                 TitleBarItem.Caption = CallerVerifier.GetString2(-1144025067)
             Else
@@ -164,13 +164,13 @@ Partial Public NotInheritable Class DataBrowserForm
             ' The caption is set again by RefreshTitle once the record's values are in the
             ' controls.
             Me.Text = CallerVerifier.GetString2(-1144464081) & PrimaryTextEdit.Text
-            DataAccess2.FillControlsFromReader(_fieldValues, RecordSource, _keyColumn, CInt(_currentId.ToString()), String.Empty, 16S, Nothing)
+            DataAccess2.FillControlsFromReader(_fieldValues, _sourceText, _keyColumn, CInt(_currentId.ToString()), String.Empty, 16S, Nothing)
             ' True only while loaded values are pushed into the controls and details are
             ' refreshed.
             _boolFlag3 = True
             GridHelper.FillControlValues(0, Me, _controlList, _fieldValues)
             LoadFromJson()
-            RefreshDetails(Nothing, Nothing)
+            OnItemLookupChanged(Nothing, Nothing)
             _boolFlag3 = False
             RefreshTitle()
             If _gridView IsNot Nothing Then UpdateCounters()
@@ -215,8 +215,8 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Sub UpdateVisibility()
         Try
-            OctonaryBarButton.Visibility = If(IsCompactMode, BarItemVisibility.Never, BarItemVisibility.Always)
-            SecondaryBar.Visible = Not IsCompactMode
+            OctonaryBarButton.Visibility = If(_compactMode, BarItemVisibility.Never, BarItemVisibility.Always)
+            SecondaryBar.Visible = Not _compactMode
             ' And evaluates both operands. The bar items are hidden only when both the grid
             ' control and its view are Nothing.
             If _gridControl Is Nothing And _gridView Is Nothing Then SetBarItemsVisibility(False) Else SetBarItemsVisibility(True)

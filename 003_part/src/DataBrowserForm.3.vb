@@ -43,18 +43,18 @@ Partial Class DataBrowserForm
             CategoryLookUp.EditValue = DBNull.Value
             PrimaryMemoEdit.Text = String.Empty
             ServiceCategoryLookUp.EditValue = DBNull.Value
-            GetSecondLookUp.EditValue = DBNull.Value
-            GetThirdLookUp.EditValue = DBNull.Value
-            GetSecondCheckEdit.Checked = False
+            SecondLookUp.EditValue = DBNull.Value
+            ThirdLookUp.EditValue = DBNull.Value
+            SecondCheckEdit.Checked = False
             EntryCompletionCheckEdit.Checked = False
-            GetThirdCheckEdit.Checked = False
+            ThirdCheckEdit.Checked = False
             ' Zero rather than DBNull, because SaveToJson converts this value with CDec, which
             ' fails on DBNull.
             GetNinthTextEdit.EditValue = 0.0
-            GetThirdMemo.Text = String.Empty
-            GetTenthTextEdit.Text = String.Empty
-            GetFourthMemo.Text = String.Empty
-            GetFirstSearchLookUp.EditValue = DBNull.Value
+            ThirdMemo.Text = String.Empty
+            TenthTextEdit.Text = String.Empty
+            FourthMemo.Text = String.Empty
+            FirstSearchLookUp.EditValue = DBNull.Value
             ItemSearchEdit.EditValue = DBNull.Value
             GetEleventhTextEdit.Text = InvoiceModels.Status.DCL_FIMNumber
             GetTwelfthTextEdit.Text = String.Empty
@@ -127,16 +127,16 @@ Partial Class DataBrowserForm
             ItemSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
             ServiceCategoryLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478908), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
             GridHelper.BindLookUpFromFile(ServiceCategoryLookUp, CStr(ServiceCategoryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetSecondLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478394), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
-            GridHelper.BindLookUpFromFile(GetSecondLookUp, CStr(GetSecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetThirdLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478098), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
-            GridHelper.BindLookUpFromFile(GetThirdLookUp, CStr(GetThirdLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetFirstSearchLookUp.Tag = CallerVerifier.GetString2(-1144214556) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144477899) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213770), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144213839)
-            GridHelper.BindSearchLookUpFromDatabase(GetFirstSearchLookUp, GetFirstSearchLookUp.Properties.View, CStr(GetFirstSearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144477123), True, True)
-            GetFirstSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
+            SecondLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478394), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
+            GridHelper.BindLookUpFromFile(SecondLookUp, CStr(SecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            ThirdLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478098), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
+            GridHelper.BindLookUpFromFile(ThirdLookUp, CStr(ThirdLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            FirstSearchLookUp.Tag = CallerVerifier.GetString2(-1144214556) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144477899) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213770), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144213839)
+            GridHelper.BindSearchLookUpFromDatabase(FirstSearchLookUp, FirstSearchLookUp.Properties.View, CStr(FirstSearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144477123), True, True)
+            FirstSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
             ' ItemSearchEdit reuses the same source text, so both search editors list the same
             ' rows.
-            ItemSearchEdit.Tag = GetFirstSearchLookUp.Tag
+            ItemSearchEdit.Tag = FirstSearchLookUp.Tag
             GridHelper.BindSearchLookUpFromDatabase(ItemSearchEdit, ItemSearchEdit.Properties.View, CStr(ItemSearchEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144477123), True, True)
             ItemSearchEdit.Properties.View.OptionsView.ShowAutoFilterRow = True
         Catch ex As Exception
@@ -207,15 +207,15 @@ Partial Class DataBrowserForm
             GetFirstComboBox.Text = transData.vehicleCategory
             PrimaryMemoEdit.Text = transData.comments
             ServiceCategoryLookUp.EditValue = transData.providedServiceCategory
-            GetSecondLookUp.EditValue = transData.invoiceKind
-            GetThirdLookUp.EditValue = transData.reasonNonIssueType
+            SecondLookUp.EditValue = transData.invoiceKind
+            ThirdLookUp.EditValue = transData.reasonNonIssueType
             GetNinthTextEdit.EditValue = transData.amount
-            GetThirdMemo.Text = transData.providedServiceCategoryOther
-            GetSecondCheckEdit.Checked = transData.nonIssueInvoice
+            ThirdMemo.Text = transData.providedServiceCategoryOther
+            SecondCheckEdit.Checked = transData.nonIssueInvoice
             EntryCompletionCheckEdit.Checked = transData.entryCompletion
-            GetThirdCheckEdit.Checked = transData.isDiffVehReturnLocation
-            GetTenthTextEdit.Text = transData.vehicleReturnLocation
-            GetFourthMemo.Text = transData.commentsUpdate
+            ThirdCheckEdit.Checked = transData.isDiffVehReturnLocation
+            TenthTextEdit.Text = transData.vehicleReturnLocation
+            FourthMemo.Text = transData.commentsUpdate
             ItemSearchEdit.EditValue = transData.TimId2
             NameEdit.Text = transData.correlateId2
             CorrelationIdEdit.Text = transData.correlateIdFIM
@@ -247,17 +247,17 @@ Partial Class DataBrowserForm
             transData.vehicleCategory = GetFirstComboBox.Text
             transData.comments = PrimaryMemoEdit.Text
             If GridHelper.ValidateLookUpEdit(ServiceCategoryLookUp, String.Empty, False, False) Then transData.providedServiceCategory = CInt(ServiceCategoryLookUp.EditValue)
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp, String.Empty, False, False) Then transData.invoiceKind = CInt(GetSecondLookUp.EditValue)
-            If GridHelper.ValidateLookUpEdit(GetThirdLookUp, String.Empty, False, False) Then transData.reasonNonIssueType = CInt(GetThirdLookUp.EditValue)
+            If GridHelper.ValidateLookUpEdit(SecondLookUp, String.Empty, False, False) Then transData.invoiceKind = CInt(SecondLookUp.EditValue)
+            If GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then transData.reasonNonIssueType = CInt(ThirdLookUp.EditValue)
             ' Throws if EditValue is Nothing or DBNull; the Catch then leaves SecondaryMemoEdit
             ' with its previous JSON.
             transData.amount = CDec(GetNinthTextEdit.EditValue)
-            transData.providedServiceCategoryOther = GetThirdMemo.Text
-            transData.nonIssueInvoice = GetSecondCheckEdit.Checked
+            transData.providedServiceCategoryOther = ThirdMemo.Text
+            transData.nonIssueInvoice = SecondCheckEdit.Checked
             transData.entryCompletion = EntryCompletionCheckEdit.Checked
-            transData.isDiffVehReturnLocation = GetThirdCheckEdit.Checked
-            transData.vehicleReturnLocation = GetTenthTextEdit.Text
-            transData.commentsUpdate = GetFourthMemo.Text
+            transData.isDiffVehReturnLocation = ThirdCheckEdit.Checked
+            transData.vehicleReturnLocation = TenthTextEdit.Text
+            transData.commentsUpdate = FourthMemo.Text
             ' A boxed Integer unboxes to Integer?; any other value type throws
             ' InvalidCastException.
             If GridHelper.ValidateSearchLookUpEdit(ItemSearchEdit, String.Empty, False, False) Then transData.TimId2 = DirectCast(ItemSearchEdit.EditValue, Integer?)
@@ -279,8 +279,8 @@ Partial Class DataBrowserForm
 
     Private Sub ReloadForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            ' Fields are reloaded only when cpag() returns True.
-            If cpag() Then
+            ' Fields are reloaded only when SaveRecord() returns True.
+            If SaveRecord() Then
                 LoadFromJson()
                 ' Right after loading, the fields match the stored JSON, so the form counts as
                 ' unchanged.

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' </summary>
     Private Async Sub OnSecondItemClick(sender As Object, e As ItemClickEventArgs)
         Try
-            Dim result As Boolean = Await ExportAndSubmitAsync(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
+            Dim result As Boolean = Await ArchiviaFattura(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
             If result Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144054382), 5000)
             Else
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' </summary>
     Private Sub OnFormShown(sender As Object, e As EventArgs)
         _isDirty = True
-        If GridHelper.ValidateLookUpEdit(GetColorLookUp(), String.Empty, False, False) Then GetFirstCheckEdit().Checked = True
+        If GridHelper.ValidateLookUpEdit(ColorLookUp, String.Empty, False, False) Then FirstCheckEdit.Checked = True
     End Sub
 
     ''' <summary>
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Sub ShowBlankPreview(sender As Object, e As EventArgs)
         Try
-            Dim previewForm As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, GetFirstSearchLookUp())
+            Dim previewForm As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, FirstSearchLookUp)
             AddOwnedForm(previewForm)
             previewForm.ShowDialog()
         Catch ex As Exception
@@ -103,10 +103,10 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Sub OpenRecordLookup(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetFirstSearchLookUp(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(FirstSearchLookUp, String.Empty, False, False) Then
                 ' A valid selection opens its detail, and CInt throws, silently caught, if
                 ' EditValue is not numeric. Without a selection the report list opens.
-                FormLauncher.OpenGridDetail(Me, CInt(GetFirstSearchLookUp().EditValue), Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
+                FormLauncher.OpenGridDetail(Me, CInt(FirstSearchLookUp.EditValue), Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
             Else
                 FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
             End If
@@ -119,12 +119,12 @@ Partial Public NotInheritable Class DataBrowserForm
             ' Each step looks up a column by name and throws if it is missing. The Catch then
             ' skips every step after the failing one, so the order decides what still gets
             ' applied.
-            CType(GetFirstSearchLookUp().Properties, RepositoryItemGridLookUpEditBase).View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-            CType(GetFirstSearchLookUp().Properties, RepositoryItemGridLookUpEditBase).View.Columns(CallerVerifier.GetString2(-1144046671)).Width = 150
+            CType(FirstSearchLookUp.Properties, RepositoryItemGridLookUpEditBase).View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+            CType(FirstSearchLookUp.Properties, RepositoryItemGridLookUpEditBase).View.Columns(CallerVerifier.GetString2(-1144046671)).Width = 150
             ' BestFitMode is set before BestFitColumns so the popup is resized to the fitted
             ' widths.
-            CType(GetFirstSearchLookUp().Properties, RepositoryItemLookUpEditBase).BestFitMode = BestFitMode.BestFitResizePopup
-            CType(GetFirstSearchLookUp().Properties, RepositoryItemGridLookUpEditBase).View.BestFitColumns()
+            CType(FirstSearchLookUp.Properties, RepositoryItemLookUpEditBase).BestFitMode = BestFitMode.BestFitResizePopup
+            CType(FirstSearchLookUp.Properties, RepositoryItemGridLookUpEditBase).View.BestFitColumns()
         Catch ex As Exception
         End Try
     End Sub
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class DataBrowserForm
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144474784), 10000)
             End If
             ' The same timestamp goes to both the date editor and the time editor.
-            GetDateEdit().DateTime = record.GetCreatedAt()
+            DateEditControl.DateTime = record.GetCreatedAt()
             StartTimeEdit().EditValue = record.GetCreatedAt()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144127664) & ex.Message.ToString(), 10000)
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class DataBrowserForm
     Private Sub OpenRecordPreview(sender As Object, e As EventArgs)
         Try
             AppHelper.LastReportPath = String.Format(CallerVerifier.GetString2(-1144474533), ItemSearchLookUp().EditValue)
-            Dim previewForm As New RecordPickerForm3(AppHelper.LastReportPath, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, GetFirstSearchLookUp())
+            Dim previewForm As New RecordPickerForm3(AppHelper.LastReportPath, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, FirstSearchLookUp)
             AddOwnedForm(previewForm)
             previewForm.ShowDialog()
         Catch ex As Exception
@@ -440,11 +440,11 @@ Partial Public NotInheritable Class DataBrowserForm
         Try
             ' A failure part way leaves the earlier assignments in place. The alert shows only
             ' when every reset succeeded.
-            GetColorLookUp().EditValue = 4
-            GetFirstCheckEdit().Checked = True
-            GetSecondCheckEdit().Checked = True
-            GetThirdLookUp().EditValue = 1
-            GetFourthMemo().Text = CallerVerifier.GetString2(-1144473378)
+            ColorLookUp.EditValue = 4
+            FirstCheckEdit.Checked = True
+            SecondCheckEdit.Checked = True
+            ThirdLookUp.EditValue = 1
+            FourthMemo.Text = CallerVerifier.GetString2(-1144473378)
             GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144473493), 5000)
         Catch ex As Exception
         End Try

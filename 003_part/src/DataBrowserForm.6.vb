@@ -414,7 +414,7 @@ Partial Public NotInheritable Class DataBrowserForm
                     Exit Sub
                 End If
             End If
-            Dim Confirmed As Boolean = Await ExportAndUpload(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True, 3)
+            Dim Confirmed As Boolean = Await ExportAndUploadAsync(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True, 3)
             If Confirmed Then
                 GridHelper.ShowErrorAlert("Fatture inviate in Conservazione a Norma !!!", 5000)
             Else

@@ -331,7 +331,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Async Sub SendRecord_ItemClick(Sender As Object, ClickArgs As ItemClickEventArgs)
         Try
-            Dim Result As Boolean = Await SendRecordAsync(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
+            Dim Result As Boolean = Await ArchiviaFattura(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
             If Result Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144054382), 5000)
             Else
@@ -344,7 +344,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Async Sub ResendRecord_ItemClick(Sender As Object, ClickArgs As ItemClickEventArgs)
         Try
-            Dim Result As Boolean = Await ResendRecordAsync(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
+            Dim Result As Boolean = Await ArchiviaFattura(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
             If Result Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144054382), 5000)
             Else

@@ -73,7 +73,6 @@ Partial Public NotInheritable Class DataBrowserForm
     Friend WithEvents _lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _searchLookUpEdit2 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _labelControl30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _timeEdit As DevExpress.XtraEditors.TimeEdit
     Friend WithEvents _dateEdit4 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _labelControl31 As DevExpress.XtraEditors.LabelControl
