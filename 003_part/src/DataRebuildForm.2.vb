@@ -205,7 +205,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
             _validationLog = String.Empty
             Try
-                If Not ValidateData() Then
+                If Not ValidateDateRange() Then
                     Me.NotesMemo.Text = _validationLog
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143703669)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub

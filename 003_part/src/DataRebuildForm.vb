@@ -42,6 +42,75 @@ Partial Public NotInheritable Class DataRebuildForm
     Friend WithEvents IncludeTotalsCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents TotalsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
+
+    ' The query text, the export folder and the tables the rebuild fills and compares, the
+    ' component container and the constructor that builds the form; no piece held them.
+    Private _filePath As String
+    Private _exportPath As String
+    Private _primaryArchiveTable As DataTable
+    Private _primaryResultsTable As DataTable
+    Private _tableArchive As DataTable
+    Private _tableResults As DataTable
+    Private _tableStatuses As DataTable
+    Private _tableItems As DataTable
+    Private _tableStaging As DataTable
+    Private _tableTemp As DataTable
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ' Controls the code uses that no piece declares.
+    Friend WithEvents ToDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents MaxDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents DetailsPanel As DevExpress.XtraEditors.PanelControl
+
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, in one
+    ' scrolling panel, with the grid views in their grids and the pages in their tab controls.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.MainLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.PrimaryCheckCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.EndDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.DatesGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.SummaryTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ProgressCaptionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.LoadProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.FooterLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.PageCheckCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.NotesLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RegionCheckCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GroupCheckCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.ResetLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ProductCheckCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.ProductLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.StatusCheckCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.StatusGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.ExportPathEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.IncludeDetailsCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.IncludeTotalsCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.TotalsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.ToDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.MaxDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.DetailsPanel = New DevExpress.XtraEditors.PanelControl()
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.MainLabel, Me.PrimaryCheckCombo, Me.StartDateEdit, Me.EndDateEdit, Me.DatesGroup, Me.SummaryTextEdit,
+            Me.ProgressCaptionLabel, Me.LoadProgressBar, Me.CancelButton, Me.FooterLabel, Me.PageCheckCombo, Me.NotesMemo,
+            Me.NotesLabel, Me.RegionCheckCombo, Me.RegionLabel, Me.GroupCheckCombo, Me.ResetLabel, Me.ProductCheckCombo,
+            Me.ProductLabel, Me.StatusCheckCombo, Me.StatusGroup, Me.ExportPathEdit, Me.IncludeDetailsCheck, Me.IncludeTotalsCheck,
+            Me.TotalsGroup, Me.ToDateEdit, Me.MaxDateEdit, Me.DetailsPanel})
+        Me.Controls.Add(layout)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+    End Sub
+
     Private Sub LoadFilterControls(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The remaining steps assume the user may use feature 203. The same number appears in
