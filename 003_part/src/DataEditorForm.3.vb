@@ -76,7 +76,7 @@ Partial Class DataEditorForm
             Dim firstPercent As Integer = Convert.ToInt32(Convert.ToDecimal(txtRate.EditValue) * 100)
             Dim secondPercent As Integer = Convert.ToInt32(Convert.ToDecimal(txtSecondRate.EditValue) * 100)
             Dim limit As Integer = CInt(txtLimit.EditValue)
-            succeeded = Await PaymentGateway2.SubmitFormAsync(ParentId, _serviceId, _stage, True, CInt(IIf(_isReadOnly, 0, 1)), firstPercent, secondPercent, limit, True, ViewMode, ItemId, txtReference.Text, Me,
+            succeeded = Await PaymentGateway2.ProcessPaymentAsync(ParentId, _serviceId, _stage, True, CInt(IIf(_isReadOnly, 0, 1)), firstPercent, secondPercent, limit, True, ViewMode, ItemId, txtReference.Text, Me,
                                  MemoToLogInMarketingSendMail, MemoSubjectInMarketingSendMail, memoDetails, OwnboxInMarketingSendMail,
                                  PasswordInMarketingSendMail, _pendingNote, CInt(IIf(chkDelay.Checked, 60, 0)), chkOption.Checked)
 

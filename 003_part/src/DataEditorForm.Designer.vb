@@ -948,6 +948,52 @@ Partial Public NotInheritable Class DataEditorForm
         Me.xtraTabPage6.PerformLayout()
         CType(Me.taxInvoiceRemark.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ctx.ResumeLayout(False)
+        ' The controls the code uses that the designer does not create, in one scrolling panel.
+        Me.ResponseMemoEdit = New DevExpress.XtraEditors.MemoEdit()
+        Me.RequestMemoEdit = New DevExpress.XtraEditors.MemoEdit()
+        Me.DetailMemoEdit = New DevExpress.XtraEditors.MemoEdit()
+        Me.CycleCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.ReferenceTwoTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.txtRate = New DevExpress.XtraEditors.TextEdit()
+        Me.SubmitTypeTwoButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.StatusPictureEdit = New DevExpress.XtraEditors.PictureEdit()
+        Me.SubmitTypeOneButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.LoadTableButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.PrimaryOptionCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.OwnboxInMarketingSendMail = New DevExpress.XtraEditors.TextEdit()
+        Me.PasswordInMarketingSendMail = New DevExpress.XtraEditors.TextEdit()
+        Me.btnShowTransactions = New DevExpress.XtraEditors.SimpleButton()
+        Me.txtDefaultRate = New DevExpress.XtraEditors.TextEdit()
+        Me.btnSubmit = New DevExpress.XtraEditors.SimpleButton()
+        Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReferenceTwoLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ReferenceOneTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ToggleCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.SecondAmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.chkRunImport = New DevExpress.XtraEditors.CheckEdit()
+        Me.txtStatus = New DevExpress.XtraEditors.TextEdit()
+        Me.chkPrint = New DevExpress.XtraEditors.CheckEdit()
+        Me.picStatus = New DevExpress.XtraEditors.PictureEdit()
+        Me.txtSecondRate = New DevExpress.XtraEditors.TextEdit()
+        Me.txtLimit = New DevExpress.XtraEditors.TextEdit()
+        Me.txtReference = New DevExpress.XtraEditors.TextEdit()
+        Me.MemoSubjectInMarketingSendMail = New DevExpress.XtraEditors.MemoEdit()
+        Me.MemoToLogInMarketingSendMail = New DevExpress.XtraEditors.MemoEdit()
+        Me.memoDetails = New DevExpress.XtraEditors.MemoEdit()
+        Me.chkDelay = New DevExpress.XtraEditors.CheckEdit()
+        Me.chkOption = New DevExpress.XtraEditors.CheckEdit()
+        Me.lblElapsed = New DevExpress.XtraEditors.LabelControl()
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.ResponseMemoEdit, Me.RequestMemoEdit, Me.DetailMemoEdit, Me.CycleCheckEdit, Me.ReferenceTwoTextEdit, Me.txtRate,
+            Me.SubmitTypeTwoButton, Me.StatusLabel, Me.StatusPictureEdit, Me.SubmitTypeOneButton, Me.LoadTableButton, Me.PrimaryOptionCheckEdit,
+            Me.OwnboxInMarketingSendMail, Me.PasswordInMarketingSendMail, Me.btnShowTransactions, Me.txtDefaultRate, Me.btnSubmit, Me.AmountEdit,
+            Me.ReferenceTwoLabel, Me.ReferenceOneTextEdit, Me.ToggleCheckEdit, Me.SecondAmountEdit, Me.chkRunImport, Me.txtStatus,
+            Me.chkPrint, Me.picStatus, Me.txtSecondRate, Me.txtLimit, Me.txtReference, Me.MemoSubjectInMarketingSendMail,
+            Me.MemoToLogInMarketingSendMail, Me.memoDetails, Me.chkDelay, Me.chkOption, Me.lblElapsed})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
 
     End Sub

@@ -273,4 +273,42 @@ DupaCar:
         End If
     End Sub
 
+
+    ' Controls the code uses that no piece declares.
+    Friend WithEvents ResponseMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents RequestMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents DetailMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents CycleCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ReferenceTwoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SubmitTypeTwoButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents StatusPictureEdit As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SubmitTypeOneButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LoadTableButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PrimaryOptionCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OwnboxInMarketingSendMail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PasswordInMarketingSendMail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnShowTransactions As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtDefaultRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnSubmit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AmountEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferenceTwoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ReferenceOneTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ToggleCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SecondAmountEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkRunImport As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtStatus As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkPrint As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents picStatus As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents txtSecondRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtLimit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtReference As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MemoSubjectInMarketingSendMail As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents MemoToLogInMarketingSendMail As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents memoDetails As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents chkDelay As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkOption As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents lblElapsed As DevExpress.XtraEditors.LabelControl
+
 End Class
