@@ -4,7 +4,7 @@ Partial Public NotInheritable Class DesignedReport2
     'Requis par le Concepteur de rapports
 
     Public Sub New()
-        bjja()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
