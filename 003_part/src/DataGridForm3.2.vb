@@ -99,11 +99,11 @@ Partial Public NotInheritable Class DataGridForm3
             End If
             ' Registers this form in slot 91; HandleFormClosed sets the slot back to Nothing.
             ServiceRegistry.SetSlot91(Me)
-            GridHelper.AddDefaultComboItems(CType(Me.ComboEditItem.Edit, RepositoryItemComboBox))
-            Me.ComboEditItem.EditValue = TranslationModule.Translate("Gelir Gider")
+            GridHelper.AddDefaultComboItems(CType(Me.BarEditItem2.Edit, RepositoryItemComboBox))
+            Me.BarEditItem2.EditValue = TranslationModule.Translate("Gelir Gider")
 
-            Me.ColumnView4.OptionsBehavior.Editable = False
-            Me.ColumnView4.OptionsFind.HighlightFindResults = True
+            Me.GridView1.OptionsBehavior.Editable = False
+            Me.GridView1.OptionsFind.HighlightFindResults = True
             Me.CheckItem01.Checked = True
             Me.GridGorunum_GelirGider.Checked = True
             ' These handlers are called directly with Nothing for sender and e, so they must not
@@ -115,12 +115,12 @@ Partial Public NotInheritable Class DataGridForm3
             ToggleMultiSelect(Nothing, Nothing)
             ' Adds the check-edit repository item to the grid's collection so grid columns can use
             ' it.
-            Me.GridControl01.RepositoryItems.Add(Me._checkEditRepository)
+            Me.GridControl.RepositoryItems.Add(Me._checkEditRepository)
             ' A missing "Hesap" setting yields 0. A value CLng cannot convert throws here, so the
             ' saved grid layout is not loaded.
             FormLauncher.LastTicks = CLng(DataAccess.SettingsKey.GetValue("Hesap", 0))
             Me.EditItem01.EditValue = FormLauncher.LastTicks
-            GridHelper.LoadGridLayoutForForm(Me, Me.ColumnView4)
+            GridHelper.LoadGridLayoutForForm(Me, Me.GridView1)
         Catch ex As Exception
             ' Any failure above lands here and skips the remaining setup steps, so the form can
             ' open partly configured.
@@ -128,8 +128,28 @@ Partial Public NotInheritable Class DataGridForm3
         Finally
             ' This runs even after an exception or after Close, so the form's text is translated
             ' on every path.
-            TranslationModule.TranslateForm(Me, Me.BarManager01, Nothing)
+            TranslationModule.TranslateForm(Me, Me.BarManager, Nothing)
         End Try
     End Sub
+
+
+    ' Bar items the code uses that no piece declares.
+    Friend WithEvents SelectionCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents CheckItem01 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents GridGorunum_GelirGider As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents FindPanelCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents GroupPanelCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents AutoFilterCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents MultiSelectCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents AutoWidthCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents FooterCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ExportFormatItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents Item18 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Item52 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Item78 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Item45 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SetSeparator03 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Item77 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Item51 As DevExpress.XtraBars.BarButtonItem
 
 End Class

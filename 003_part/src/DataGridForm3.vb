@@ -129,13 +129,13 @@ Partial Public NotInheritable Class DataGridForm3
         Me.Item51.Visibility = GridHelper.BoolToIndex(showItem51)
         ' MultiSelect decides whether more than one row or cell can be selected at once. The mode
         ' below decides whether a selection is made of whole rows or single cells.
-        Me.ListView1.OptionsSelection.MultiSelect = multiSelect
+        Me.GridView1.OptionsSelection.MultiSelect = multiSelect
         ' The mode is set even when multiSelect is False. If MultiSelect is turned on later, the
         ' chosen row or cell mode then applies.
         If rowSelect Then
-            Me.ListView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
+            Me.GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
-            Me.ListView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+            Me.GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
         ' This must stay the last step. InitializeComponent sets the designer size, and restoring
         ' the bounds earlier would let that size win. The defaults of 1024 by 728 are handed on to
