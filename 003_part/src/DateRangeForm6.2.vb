@@ -29,7 +29,7 @@ Partial Public NotInheritable Class DateRangeForm6
 
 
 
-            _codeEdit.Text = _captionText
+            CodeText.Text = _captionText
             Dim filterList As String = String.Empty
             ' The saved list is used only when the first setting is true and the second is
             ' non-empty. Semicolons become commas for the query text, so "3;7;9" becomes "3,7,9".
@@ -37,8 +37,8 @@ Partial Public NotInheritable Class DateRangeForm6
 
             ' The Tag keeps the list query. The filter clause is spliced in only for a non-empty
             ' list, so an empty setting gives the unfiltered query.
-            _statusCombo.Tag = CallerVerifier.GetString2(-1145007889) & IIf(filterList.Length > 0, CallerVerifier.GetString2(-1144841228) & filterList & CallerVerifier.GetString2(-1144051193), String.Empty) & CallerVerifier.GetString2(-1144841308)
-            GridHelper.BindCheckedComboBoxToQuery(_statusCombo, _statusCombo.Tag, CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
+            StatusList.Tag = CallerVerifier.GetString2(-1145007889) & IIf(filterList.Length > 0, CallerVerifier.GetString2(-1144841228) & filterList & CallerVerifier.GetString2(-1144051193), String.Empty) & CallerVerifier.GetString2(-1144841308)
+            GridHelper.BindCheckedComboBoxToQuery(StatusList, StatusList.Tag, CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
 
             ' DataAccess.ControlTypeName is shared and reused as the query holder here, at the
             ' product preselection and in ApplyDateLimits, so it must be set right before each
@@ -46,23 +46,23 @@ Partial Public NotInheritable Class DateRangeForm6
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704878) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144100262)
             ' Preselects the user's saved status choices from the concatenated column.
             ' RefreshEditValue makes the checked items match the new EditValue.
-            _statusCombo.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
-            _statusCombo.RefreshEditValue()
+            StatusList.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+            StatusList.RefreshEditValue()
 
-            _regionCombo.Tag = CallerVerifier.GetString2(-1143704963)
-            GridHelper.BindCheckedComboBoxToQuery(_regionCombo, _regionCombo.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
+            RegionList.Tag = CallerVerifier.GetString2(-1143704963)
+            GridHelper.BindCheckedComboBoxToQuery(RegionList, RegionList.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
             ' Region and warehouse have no saved preselection and start with every item checked.
-            _regionCombo.CheckAll()
+            RegionList.CheckAll()
 
-            _warehouseCombo.Tag = CallerVerifier.GetString2(-1143704327)
-            GridHelper.BindCheckedComboBoxToQuery(_warehouseCombo, _warehouseCombo.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
-            _warehouseCombo.CheckAll()
+            CategoryList.Tag = CallerVerifier.GetString2(-1143704327)
+            GridHelper.BindCheckedComboBoxToQuery(CategoryList, CategoryList.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
+            CategoryList.CheckAll()
 
-            _productCombo.Tag = CallerVerifier.GetString2(-1144146420)
-            GridHelper.BindCheckedComboBoxToQuery(_productCombo, _productCombo.Tag, CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
+            ProductList.Tag = CallerVerifier.GetString2(-1144146420)
+            GridHelper.BindCheckedComboBoxToQuery(ProductList, ProductList.Tag, CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144246894))
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704484) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144100262)
-            _productCombo.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
-            _productCombo.RefreshEditValue()
+            ProductList.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+            ProductList.RefreshEditValue()
             _lastFilter = AppHelper.RemoveFormattingChars(DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1143703843)), CallerVerifier.GetString2(-1144076964))
             ' PadLeft makes the value at least 12 characters, so a 4-character value gets 8
             ' leading underscores.
@@ -81,12 +81,12 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub RefreshPeriodText()
         Try
             ' Both dates use the same format, and .Date drops the time part.
-            Dim endText As String = Format(_endDateEdit.DateTime.Date, CallerVerifier.GetString2(-1143703931))
-            Dim startText As String = Format(_startDateEdit.DateTime.Date, CallerVerifier.GetString2(-1143703931))
+            Dim endText As String = Format(EndDate.DateTime.Date, CallerVerifier.GetString2(-1143703931))
+            Dim startText As String = Format(StartDate.DateTime.Date, CallerVerifier.GetString2(-1143703931))
             ' The end date comes before the start date in this text. Both texts share the prefix,
             ' _lastFilter and separators and differ only in the final suffix.
-            _searchEdit.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674124)
-            _nameEdit.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674145)
+            SearchText.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674124)
+            NameText.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674145)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143578423) & ex.Message.ToString, 10000)
         End Try
@@ -121,12 +121,12 @@ Partial Public NotInheritable Class DateRangeForm6
             ' When the value still equals the baseline, no query returned a later date. The two
             ' back colours show whether a date was found.
             If latestDate = CDate(CallerVerifier.GetString2(-1144842496)) Then
-                _startDateEdit.BackColor = Color.AliceBlue
+                StartDate.BackColor = Color.AliceBlue
             Else
-                _startDateEdit.BackColor = Color.Azure
+                StartDate.BackColor = Color.Azure
             End If
             ' The start date shows the latest date found, or the baseline when none was found.
-            _startDateEdit.EditValue = latestDate
+            StartDate.EditValue = latestDate
         Catch ex As Exception
         End Try
     End Sub

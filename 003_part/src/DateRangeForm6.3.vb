@@ -83,7 +83,7 @@ Partial Public NotInheritable Class DateRangeForm6
     End Function
 
     Private Sub OpenSelectionDialog(sender As Object, e As EventArgs)
-        Dim Frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, GetContractList(), String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+        Dim Frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, ContractList, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         ' Owning the dialog keeps it tied to this form while it is open.
         AddOwnedForm(Frm)
         Frm.ShowDialog()
@@ -92,11 +92,11 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub UpdateItemCount(sender As Object, e As EventArgs)
         Try
             Dim CountedRows As Int32
-            If GetContractList().EditValue = String.Empty Then
+            If ContractList.EditValue = String.Empty Then
                 CountedRows = 0
             Else
                 ' The list is comma-separated, so "a,b,c" counts 3.
-                Dim SelectedItems As String() = GetContractList().EditValue.ToString.Split(","c)
+                Dim SelectedItems As String() = ContractList.EditValue.ToString.Split(","c)
                 CountedRows = SelectedItems.Length
             End If
 
@@ -105,14 +105,14 @@ Partial Public NotInheritable Class DateRangeForm6
             _currentPage = CountedRows
             NoteLabel.Text = String.Format("{0}: {1}", TranslationModule.Translate("ردیف انتخاب شده"), CountedRows)
 
-            GetContractList().RefreshEditValue()
+            ContractList.RefreshEditValue()
         Catch
         End Try
     End Sub
 
 
     Private Function IsItemCountUnchanged() As Boolean
-        If GetContractList().Properties.Items.Count = _currentPage Then
+        If ContractList.Properties.Items.Count = _currentPage Then
             Return True
         Else
             Return False

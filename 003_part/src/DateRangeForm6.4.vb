@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DateRangeForm6
 
             If ShowAllCheck.Checked Then
 
-                If GetItemList().EditValue.ToString.Length > 0 Then
+                If ItemList.EditValue.ToString.Length > 0 Then
 
                     _currentQuery = CallerVerifier.GetString2(-1143674188) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143033688), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143715341) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143033697), CallerVerifier.GetString2(-1144099316)) &
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class DateRangeForm6
                         CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) &
                         CallerVerifier.GetString2(-1144100262) &
                         IIf(ProductList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & ProductList.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
-                        IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & GetItemList().EditValue & CallerVerifier.GetString2(-1144051193))
+                        IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & ItemList.EditValue & CallerVerifier.GetString2(-1144051193))
 
                     GroupOneMainTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1144031639))
 
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class DateRangeForm6
                 End If
 
 
-                If GetItemList().EditValue.ToString.Length > 0 Then
+                If ItemList.EditValue.ToString.Length > 0 Then
                     _currentQuery = CallerVerifier.GetString2(-1143715036) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143714418) & CStr(FormLauncher.ColorSchemeIndex) &
                         CallerVerifier.GetString2(-1143714446) & CStr(FormLauncher.ColorSchemeIndex) &
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class DateRangeForm6
                         CallerVerifier.GetString2(-1144100262) &
                         IIf(ProductList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & ProductList.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         CallerVerifier.GetString2(-1143713814) &
-                        IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & GetItemList().EditValue & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & ItemList.EditValue & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143713867)
 
                     GroupOneExtraTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1144031639))
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class DateRangeForm6
                         CallerVerifier.GetString2(-1144100262) &
                         IIf(ProductList.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & ProductList.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         CallerVerifier.GetString2(-1143713814) &
-                        IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & GetItemList().EditValue & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(IsItemCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & ItemList.EditValue & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143734119) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143713438), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1143712307) &

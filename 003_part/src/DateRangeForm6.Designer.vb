@@ -686,6 +686,15 @@ Partial Class DateRangeForm6
         Me.DetailPage.ResumeLayout(False)
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ActiveCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The controls the code uses that the designer does not create, in one scrolling panel.
+        Me.ContractList = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.ItemList = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.txt_Content = New DevExpress.XtraEditors.MemoEdit()
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Bottom
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.ContractList, Me.ItemList, Me.txt_Content})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -736,5 +745,10 @@ Partial Class DateRangeForm6
     Friend WithEvents HintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
+
+    ' Controls the code uses that no piece declares.
+    Friend WithEvents ContractList As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents ItemList As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents txt_Content As DevExpress.XtraEditors.MemoEdit
 
 End Class
