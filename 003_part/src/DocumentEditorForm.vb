@@ -7,6 +7,9 @@ Partial NotInheritable Class DocumentEditorForm
 
     'Windows Form Designer tarafından gerekli
     Private _components As System.ComponentModel.IContainer
+    ' The button whose name keys the owned search window; no piece declares it, and the designer does
+    ' not place it.
+    Friend WithEvents btnQRResim As New DevExpress.XtraEditors.SimpleButton With {.Name = NameOf(btnQRResim)}
 
 
     'Liste Sorgu

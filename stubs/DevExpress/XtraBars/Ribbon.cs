@@ -137,6 +137,11 @@ namespace DevExpress.XtraBars.Ribbon
         public object Tag { get; set; }
     }
 
+    // The category's colours and the group's caption image, as designer code sets them.
+    public partial class RibbonPageCategory { public DevExpress.Utils.AppearanceObject Appearance { get; } = new DevExpress.Utils.AppearanceObject(); }
+    public partial class RibbonPageGroup { public RibbonPageGroupImageOptions ImageOptions { get; } = new RibbonPageGroupImageOptions(); }
+    public class RibbonPageGroupImageOptions { public Image Image { get; set; } }
+
     public partial class RibbonStatusBar : Control
     {
         public RibbonStatusBar() { ItemLinks = new BarItemLinkCollection(null); Dock = DockStyle.Bottom; Height = 24; }

@@ -148,6 +148,8 @@ namespace DevExpress.XtraRichEdit.UI
     // Links the command items to the control they act on.
     public class RichEditBarController : Component, ISupportInitialize
     {
+        public RichEditBarController() { }
+        public RichEditBarController(IContainer container) { container?.Add(this); }
         public List<BarItem> BarItems { get; } = new List<BarItem>();
         public Control Control { get; set; }
         public void BeginInit() { }
