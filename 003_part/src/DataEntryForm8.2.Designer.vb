@@ -74,4 +74,9 @@ Partial Public NotInheritable Class DataEntryForm8
     Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit22 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+
+    ' The tracking page and the two texts the shipment code reads; no piece declares them.
+    Friend WithEvents btraking As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TxtMotif_arret As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Txt_email2 As DevExpress.XtraEditors.TextEdit
 End Class

@@ -168,7 +168,7 @@ Partial Public NotInheritable Class DataEntryForm8
         If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144099316) Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144013994)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            SubmitOrderAsync()
+            SendShipmentRequest()
         End If
     End Sub
 
@@ -250,7 +250,7 @@ Partial Public NotInheritable Class DataEntryForm8
     End Sub
 
     Private Sub OnSubmitShipmentClick(sender As Object, e As EventArgs)
-        RefreshRatesAsync()
+        SubmitShipmentAsync()
     End Sub
 
     Private Sub OnFormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

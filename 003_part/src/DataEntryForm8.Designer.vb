@@ -1228,6 +1228,13 @@ Partial Public NotInheritable Class DataEntryForm8
         CType(Me.TextEdit16.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.XtraTabPage4.ResumeLayout(False)
         CType(Me.MemoEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The tracking page and the texts the code uses that the designer does not create.
+        Me.btraking = New DevExpress.XtraTab.XtraTabPage()
+        Me.TxtMotif_arret = New DevExpress.XtraEditors.TextEdit()
+        Me.Txt_email2 = New DevExpress.XtraEditors.TextEdit()
+        Me.btraking.Controls.AddRange(New System.Windows.Forms.Control() {Me.TxtMotif_arret, Me.Txt_email2})
+        Me.Txt_email2.Top = Me.TxtMotif_arret.Bottom
+        Me.XtraTabControl1.TabPages.Add(Me.btraking)
         Me.ResumeLayout(False)
 
     End Sub
