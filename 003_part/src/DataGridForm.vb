@@ -15,6 +15,12 @@ Public NotInheritable Class DataGridForm
     Dim gridid As String
     Dim kovquery As String
     Dim ds As DataSet
+    ' The caption texts and key column names the form reads; they are not in the source, so each holds
+    ' its own name, as the project's other missing text does.
+    Private Const MindKijelol As String = NameOf(MindKijelol)
+    Private Const Aramgrid As String = NameOf(Aramgrid)
+    Private Const Siralista As String = NameOf(Siralista)
+    Private Const LatszamiSorszam As String = NameOf(LatszamiSorszam)
 
     ''' <summary>
     ''' Column captions apply only when columnFields is set, and they are paired with
