@@ -96,7 +96,7 @@ Public NotInheritable Class DataEntryForm7
             BtnSaveAdd.Enabled = False
             If SaveDocument() Then
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshButton_ItemClick(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
                 LinkDocument(new_doc_id)

@@ -33,7 +33,7 @@ Public Class DataSearchForm
             GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit4, SearchLookUpEdit4.Properties.View, CStr(SearchLookUpEdit4.Tag), "Nhà cung cấp", "KEY_", "list01_Partner", True, True)
             SearchLookUpEdit4.Properties.View.OptionsView.ShowAutoFilterRow = True
 
-            GridHelper.BindSearchLookUpFromDatabase(SearchLookUpEdit1, SearchLookUpEdit1.Properties.View, RemoteSync.LoadSortedTree(CallerVerifier.GetString2(-1143200963), ""), CallerVerifier.GetString2(-1144428399), CallerVerifier.GetString2(-1143200963), CallerVerifier.GetString2(-1143201004), True, True)
+            GridHelper.BindSearchLookUpFromTable(SearchLookUpEdit1, SearchLookUpEdit1.Properties.View, RemoteSync.LoadSortedTree(CallerVerifier.GetString2(-1143200963), ""), CallerVerifier.GetString2(-1144428399), CallerVerifier.GetString2(-1143200963), CallerVerifier.GetString2(-1143201004), True, True)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -46,7 +46,7 @@ Public Class DataSearchForm
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
             If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit4, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit1, "", False, False) Then
-                strSQL = CallerVerifier.GetString2(-1143165944) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot74().__n154cd6d14aef68d823567b8b().Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit4.EditValue & "," & LookUpEdit1.EditValue & ""
+                strSQL = CallerVerifier.GetString2(-1143165944) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot74().notesMemo.Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit4.EditValue & "," & LookUpEdit1.EditValue & ""
                 DataAccess2.ExecuteWithStatus(strSQL, 30, True, True, True)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -62,7 +62,7 @@ Public Class DataSearchForm
                 If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit4, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit1, "", False, False) Then
                     strSQL = "EXEC spd_Van_LocBoPACK " & SearchLookUpEdit4.EditValue & "," & LookUpEdit1.EditValue & ""
                     Dim abc As String = DataAccess2.ExecuteScalarString(strSQL)
-                    ServiceRegistry.GetSlot74().xnf(abc)
+                    ServiceRegistry.GetSlot74().SetContent(abc)
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 End If
@@ -93,7 +93,7 @@ Public Class DataSearchForm
                 If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit7, "", False, False) Then
                     strSQL = "EXEC spd_Van_LoadPhieuXuatKhoTuDo " & SearchLookUpEdit1.EditValue & "," & LookUpEdit7.EditValue & ""
                     Dim abc As String = DataAccess2.ExecuteScalarString(strSQL)
-                    ServiceRegistry.GetSlot74().xnf(abc)
+                    ServiceRegistry.GetSlot74().SetContent(abc)
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 End If
@@ -110,7 +110,7 @@ Public Class DataSearchForm
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         Try
             If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit7, "", False, False) Then
-                strSQL = CallerVerifier.GetString2(-1143165678) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot74().__n154cd6d14aef68d823567b8b().Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit1.EditValue & "," & LookUpEdit7.EditValue & ""
+                strSQL = CallerVerifier.GetString2(-1143165678) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot74().notesMemo.Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit1.EditValue & "," & LookUpEdit7.EditValue & ""
                 DataAccess2.ExecuteWithStatus(strSQL, 30, True, True, True)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
