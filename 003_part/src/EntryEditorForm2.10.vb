@@ -54,14 +54,14 @@ Partial Public NotInheritable Class EntryEditorForm2
                     columns = CallerVerifier.GetString2(-1142115685)
                     values = _currentId.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(description) & CallerVerifier.GetString2(-1142115763)
 
-                    If GridHelper.ValidateLookUpEdit(GetComboBox6(), String.Empty, False, False) Then
+                    If GridHelper.ValidateLookUpEdit(ComboBox6, String.Empty, False, False) Then
                         columns = columns & CallerVerifier.GetString2(-1142115748)
-                        values = values & GetComboBox6().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        values = values & ComboBox6.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     End If
 
-                    If GridHelper.ValidateLookUpEdit(GetComboBox7(), String.Empty, False, False) Then
+                    If GridHelper.ValidateLookUpEdit(ComboBox7, String.Empty, False, False) Then
                         columns = columns & CallerVerifier.GetString2(-1142115803)
-                        values = values & GetComboBox7().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        values = values & ComboBox7.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     End If
 
                     If address.Length > 0 Then
@@ -153,14 +153,14 @@ Partial Public NotInheritable Class EntryEditorForm2
                     columns = CallerVerifier.GetString2(-1142115685)
                     values = _currentId.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(description) & CallerVerifier.GetString2(-1142115763)
 
-                    If GridHelper.ValidateLookUpEdit(GetComboBox6(), String.Empty, False, False) Then
+                    If GridHelper.ValidateLookUpEdit(ComboBox6, String.Empty, False, False) Then
                         columns = columns & CallerVerifier.GetString2(-1142115748)
-                        values = values & GetComboBox6().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        values = values & ComboBox6.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     End If
 
-                    If GridHelper.ValidateLookUpEdit(GetComboBox7(), String.Empty, False, False) Then
+                    If GridHelper.ValidateLookUpEdit(ComboBox7, String.Empty, False, False) Then
                         columns = columns & CallerVerifier.GetString2(-1142115803)
-                        values = values & GetComboBox7().EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                        values = values & ComboBox7.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                     End If
 
                     If address.Length > 0 Then
@@ -209,8 +209,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                     If linkToSource And recordId > 0 Then
                         oleCmd.CommandText = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142118913) & newId.ToString & CallerVerifier.GetString2(-1144132016) & recordId.ToString & CallerVerifier.GetString2(-1144100262)
                         oleCmd.ExecuteNonQuery()
-                        GridHelper.RefreshLookUpValue(CategoryLookUp)
-                        CategoryLookUp.EditValue = newId
+                        GridHelper.RefreshLookUpValue(CategoryLookUpEdit)
+                        CategoryLookUpEdit.EditValue = newId
                     End If
 
                     If askConfirm Then
@@ -253,10 +253,10 @@ Partial Public NotInheritable Class EntryEditorForm2
 
         Try
             GetText07().Text = String.Empty
-            GetText08().Text = String.Empty
-            GetText09().Text = String.Empty
+            Text08.Text = String.Empty
+            Text09.Text = String.Empty
             GetSearchBox().Text = String.Empty
-            Text5.Text = String.Empty
+            Text5Edit.Text = String.Empty
             GetFilterComboBox().Text = String.Empty
             GetComboBox01().Text = String.Empty
             GetTextBox1().Text = String.Empty
@@ -385,7 +385,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             SalesReports.SendRecordNotice(_currentId, True)
 
-            GetTotalEdit().EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142115314) & CStr(_currentId))
+            TotalEdit.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142115314) & CStr(_currentId))
 
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142114817) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -410,9 +410,9 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144913023)) = True Then Exit Sub
 
-            Dim selectedId As Integer = DataAccess2.ToIntOrDefault(GetLookUp12().EditValue, -1)
+            Dim selectedId As Integer = DataAccess2.ToIntOrDefault(LookUp12.EditValue, -1)
 
-            Dim childForm As New RecordGridForm14(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144913053)), String.Empty, CStr(selectedId), True, True, True, GetLookUp12(), Nothing, Nothing)
+            Dim childForm As New RecordGridForm14(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144913053)), String.Empty, CStr(selectedId), True, True, True, LookUp12, Nothing, Nothing)
             Me.AddOwnedForm(childForm)
             childForm.Show()
 
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114869) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114980)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114980)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -455,7 +455,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114573) & _currentId.ToString & CallerVerifier.GetString2(-1142114728) & _currentId.ToString & CallerVerifier.GetString2(-1143548900)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -472,7 +472,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114573) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114372)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114467) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114119)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114119)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114216) & _currentId.ToString & CallerVerifier.GetString2(-1142113884) & _currentId.ToString & CallerVerifier.GetString2(-1143548900)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114017)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142114017)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -523,7 +523,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142114216) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113578)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113578)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -540,7 +540,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142113667) & _currentId.ToString & CallerVerifier.GetString2(-1144245696)
 
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113320)) & Text4.Text, DataAccess.ControlTypeName, False, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113320)) & Text4Edit.Text, DataAccess.ControlTypeName, False, False, False, False, True)
 
         Catch ex As Exception
 
@@ -557,7 +557,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142113435) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113081)) & Text4.Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142113081)) & Text4Edit.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 
@@ -574,7 +574,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142113136) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112784)) & Text4.Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112784)) & Text4Edit.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 
@@ -591,7 +591,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142112893) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112532)) & Text4.Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112532)) & Text4Edit.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 
@@ -608,7 +608,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142112577) & _currentId.ToString & CallerVerifier.GetString2(-1144051193)
 
-            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112740)) & Text4.Text, DataAccess.ControlTypeName)
+            FormLauncher.ShowChartPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142112740)) & Text4Edit.Text, DataAccess.ControlTypeName)
 
         Catch ex As Exception
 

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' RefreshCaption only updates GetText06 while this is True.
+    ''' RefreshCaption only updates Text06 while this is True.
     ''' </summary>
     Private hasEditMask As Boolean
 
@@ -189,9 +189,9 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ApplyLookupText(sender As Object, e As EventArgs)
         Try
-            ' If the conversion throws, GetTextBox12 keeps its previous text and no message
+            ' If the conversion throws, TextBox12 keeps its previous text and no message
             ' appears.
-            GetTextBox12.Text = NumberToWords.SpellOutDigits(GetTextEdit23.Text)
+            TextBox12.Text = NumberToWords.SpellOutDigits(GetTextEdit23.Text)
 
         Catch ex As Exception
         End Try
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GroupLookUp1, 350, 600, IIf(IsDBNull(GroupLookUp1.EditValue), 0, GroupLookUp1.EditValue), Nothing, 70)
     End Sub
     Private Sub ShowLookupDialogB(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GetComboBox2, 350, 600, IIf(IsDBNull(GetComboBox2.EditValue), 0, GetComboBox2.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), ComboBox2, 350, 600, IIf(IsDBNull(ComboBox2.EditValue), 0, ComboBox2.EditValue), Nothing, 70)
     End Sub
     Private Sub ShowLookupDialogC(sender As Object, e As EventArgs)
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GroupLookUp3, 350, 600, IIf(IsDBNull(GroupLookUp3.EditValue), 0, GroupLookUp3.EditValue), Nothing, 70)
@@ -257,9 +257,9 @@ Partial Public NotInheritable Class EntryEditorForm2
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880725)) = False Then
                 ' Falls back to -1 when EditValue cannot be turned into an integer, so the form
                 ' still opens.
-                Dim Codigo As Integer = DataAccess2.ToIntOrDefault(GetComboBox6.EditValue, -1)
+                Dim Codigo As Integer = DataAccess2.ToIntOrDefault(ComboBox6.EditValue, -1)
 
-                Dim frm As New RecordListForm11(CallerVerifier.GetString2(-1144101327), [String].Empty, [String].Empty, Codigo, True, True, True, GetComboBox6, Nothing)
+                Dim frm As New RecordListForm11(CallerVerifier.GetString2(-1144101327), [String].Empty, [String].Empty, Codigo, True, True, True, ComboBox6, Nothing)
                 AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub OpenDocumentFolder(sender As Object, e As EventArgs)
-        AppHelper.TogglePasswordMask(GetTextBox6)
+        AppHelper.TogglePasswordMask(TextBox6)
     End Sub
 
 
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub OpenLinkFromField(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(GetTextBox9.Text)
+        AppHelper.OpenFileWithSplash(TextBox9.Text)
     End Sub
 
     Private Sub ApplyMaxLengthFromTag(sender As Object, e As EventArgs)
@@ -421,10 +421,10 @@ Partial Public NotInheritable Class EntryEditorForm2
         _isDirty = True
         ' These captions are used without passing through TranslationModule.Translate, unlike the
         ' ones in ToggleCheckCaption.
-        If GetEnabledCheck.Checked = True Then
-            GetEnabledCheck.Text = CallerVerifier.GetString2(-1144023861)
+        If EnabledCheck.Checked = True Then
+            EnabledCheck.Text = CallerVerifier.GetString2(-1144023861)
         Else
-            GetEnabledCheck.Text = CallerVerifier.GetString2(-1144024232)
+            EnabledCheck.Text = CallerVerifier.GetString2(-1144024232)
         End If
 
     End Sub
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143002987)) = False Then
 
-                Dim frm As New TreeSelectionForm2(Nothing, Nothing, Nothing, GetTextBox2)
+                Dim frm As New TreeSelectionForm2(Nothing, Nothing, Nothing, TextBox2)
                 AddOwnedForm(frm)
                 frm.Show()
 
@@ -467,9 +467,9 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The browser is modal, so FormLauncher.CurrentRow is read only after it closes.
             frm.ShowDialog()
 
-            ' Without a row, GetTextBox10 is left unchanged.
+            ' Without a row, TextBox10 is left unchanged.
             If FormLauncher.CurrentRow IsNot Nothing Then
-                GetTextBox10.Text = FormLauncher.CurrentRow(CallerVerifier.GetString2(-1144101327))
+                TextBox10.Text = FormLauncher.CurrentRow(CallerVerifier.GetString2(-1144101327))
             End If
 
         Catch ex As Exception
@@ -497,11 +497,11 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub OpenPrimaryLink(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(GetTextBox8.Text)
+        AppHelper.OpenFileWithSplash(TextBox8.Text)
     End Sub
 
     Private Sub OpenSecondaryLink(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(GetTextBox7.Text)
+        AppHelper.OpenFileWithSplash(TextBox7.Text)
     End Sub
 
     Private Sub OpenAccountEditor(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -511,10 +511,10 @@ Partial Public NotInheritable Class EntryEditorForm2
 
                 Dim IdConductor As Integer = 0
                 ' If validation fails, IdConductor stays 0 and the editor still opens, with 0.
-                If GridHelper.ValidateLookUpEdit(GetLookUp12, [String].Empty, False, False) = True Then
+                If GridHelper.ValidateLookUpEdit(LookUp12, [String].Empty, False, False) = True Then
                     ' EditValue is converted implicitly to Integer. A value that cannot convert
                     ' throws, and the exception is swallowed below.
-                    IdConductor = GetLookUp12.EditValue
+                    IdConductor = LookUp12.EditValue
                 End If
 
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -546,8 +546,8 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If hasEditMask = True Then
                 ' ConnectionLabel is placed in front of GetText4's text. Any exception leaves
-                ' GetText06 as it was.
-                GetText06.Text = FormLauncher.ConnectionLabel + GetText4.Text
+                ' Text06 as it was.
+                Text06.Text = FormLauncher.ConnectionLabel + GetText4.Text
             End If
         Catch ex As Exception
         End Try
@@ -557,14 +557,14 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If _currentId = 0 Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144207250), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Finally still runs on this Exit Sub. GetActionButton13 is re-enabled and
+                ' Finally still runs on this Exit Sub. ActionButton13 is re-enabled and
                 ' CloseForm is called with no wait form open.
                 Exit Sub
             End If
 
             ' The button is disabled so that a second click cannot start another open while this
             ' one is running.
-            GetActionButton13.Enabled = False
+            ActionButton13.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) = False Then
 
@@ -580,7 +580,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Finally
             ' The button is re-enabled whether or not the form opened, so it cannot stay disabled
             ' after a failure.
-            GetActionButton13.Enabled = True
+            ActionButton13.Enabled = True
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub

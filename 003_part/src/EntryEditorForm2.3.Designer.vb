@@ -2,39 +2,39 @@ Partial Class EntryEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Grid1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents TabPage7 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GroupBox3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Group2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Panel2 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents Button12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton34 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button13 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button14 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Grid2 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents LookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents AddressGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LookUp3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GroupBox4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit21 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FieldEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Button15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label32 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Button16 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ErrorProvider1 As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
-    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents TextEdit22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValidationProvider As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
+    Friend WithEvents LogoPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents FieldEdit4 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEdit23 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label33 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit24 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit25 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FieldEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FieldEdit6 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label35 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label36 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FieldEdit7 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEdit27 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label37 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit28 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FieldEdit8 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label38 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ExportItem2 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RowMenu As System.Windows.Forms.ContextMenuStrip

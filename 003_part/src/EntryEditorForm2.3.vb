@@ -15,7 +15,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents newItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents refreshItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents totalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents categoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CategoryLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents menuItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents printItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents enabledCheck As DevExpress.XtraEditors.CheckEdit
@@ -73,9 +73,9 @@ Partial Public NotInheritable Class EntryEditorForm2
             If StringList6.Count > 0 Then
                 Return True
             End If
-            rowCount = CType(GetDetailGridView(), ColumnView).DataRowCount
+            rowCount = CType(DetailGridView, ColumnView).DataRowCount
             For j = 0 To rowCount - 1
-                _currentRow = CType(GetDetailGridView(), ColumnView).GetDataRow(j)
+                _currentRow = CType(DetailGridView, ColumnView).GetDataRow(j)
                 If _currentRow.RowState <> DataRowState.Unchanged Then
                     Return True
                 End If
@@ -119,9 +119,9 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If Not MainMenuHelper.IsFeatureAllowed(211, CallerVerifier.GetString2(-1144247508)) Then
                 Label8.Visible = False
-                Text6.Visible = False
-                GetGroup1().Visible = False
-                GetFeatureGroup().Visible = False
+                Text6Edit.Visible = False
+                Group1.Visible = False
+                FeatureGroup.Visible = False
             End If
             ' VB's And evaluates both sides. The buttons stay visible only when ActiveFilterCount
             ' is exactly 1 and DataAccess.IsDirty is True.
@@ -143,36 +143,36 @@ Partial Public NotInheritable Class EntryEditorForm2
             AppHelper.ApplyPasswordPolicy(TextEdit23, isEditable, MainMenuHelper.FeatureOneEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(TextEdit27, isEditable, MainMenuHelper.FeatureTwoEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetText07(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit1, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetComboBox01(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFilterComboBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit2(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(Text5, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit2, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text5Edit, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetSearchBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetTextBox1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             ' With a trial license and GetCheckBox1 unchecked, both controls are shown whatever
             ' the feature flags say. Otherwise each is hidden when its feature is enabled.
             If MainMenuHelper.IsTrialLicense And Not GetCheckBox1().Checked Then
-                GetGroup2().Visible = True
+                Group2.Visible = True
                 Button4.Visible = True
             Else
-                GetGroup2().Visible = Not MainMenuHelper.FeatureThreeEnabled
+                Group2.Visible = Not MainMenuHelper.FeatureThreeEnabled
                 Button4.Visible = Not MainMenuHelper.FeatureSevenEnabled
             End If
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit3(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit4(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit5(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText04(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit3, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit4, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit5, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text04, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(TextEdit45, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit6(), isEditable, MainMenuHelper.FeatureFiveEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit6, isEditable, MainMenuHelper.FeatureFiveEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(TextEdit51, isEditable, MainMenuHelper.FeatureSixEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit7(), isEditable, MainMenuHelper.FeatureSevenEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit54(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit8(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(Text3, isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(Text2, isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit7, isEditable, MainMenuHelper.FeatureSevenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit54, isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit8, isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text3Edit, isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text2Edit, isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(FilterBox, isEditable, MainMenuHelper.FeatureElevenEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit9(), isEditable, MainMenuHelper.FeatureTwelveEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit9, isEditable, MainMenuHelper.FeatureTwelveEnabled, Not GetCheckBox1().Checked)
         Catch ex As Exception
             ' An exception leaves the fields already processed in their new state and the rest
             ' unchanged.
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' also closes the form, and an existing record stays open read-only for this
                 ' command.
                 If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144247524)) Then
-                    GetCommandButton20().Visibility = BarItemVisibility.Never
+                    CommandButton20.Visibility = BarItemVisibility.Never
                     If _isNewRecord Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 1 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Flag8 = True
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList15.Add(CallerVerifier.GetString2(-1144216835))
                 ' These lists hold one blank entry per Record3 column, matching the Record2 lists
                 ' above.
-                countA = DataAccess.CreateBlankStrings(Record3.Columns.Count)
+                StringList11 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
                 StringList12 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
 
 
@@ -268,33 +268,33 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' A stored setting takes priority over ProfileName. If both are empty, the
                 ' designer mask is kept. The mask is a fixed prefix followed by the chosen value.
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty) <> String.Empty Then
-                    Text4.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
-                    Text4.Properties.Mask.MaskType = MaskType.Simple
+                    Text4Edit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
+                    Text4Edit.Properties.Mask.MaskType = MaskType.Simple
                 Else
                     If MainMenuHelper.ProfileName.Length > 0 Then
-                        Text4.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
-                        Text4.Properties.Mask.MaskType = MaskType.Simple
+                        Text4Edit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
+                        Text4Edit.Properties.Mask.MaskType = MaskType.Simple
                     End If
                 End If
 
                 ' This follows the same rule as the mask above, falling back to ApplicationPath.
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty) <> String.Empty Then
-                    GetText06().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
-                    GetText06().Properties.Mask.MaskType = MaskType.Simple
+                    Text06.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
+                    Text06.Properties.Mask.MaskType = MaskType.Simple
                 Else
                     If MainMenuHelper.ApplicationPath.Length > 0 Then
-                        GetText06().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
-                        GetText06().Properties.Mask.MaskType = MaskType.Simple
+                        Text06.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
+                        Text06.Properties.Mask.MaskType = MaskType.Simple
                     End If
                 End If
 
 
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142105172), False) = 1 Then hasEditMask = True
 
-                GetSortLabel().Text = FormLauncher.ContactEmail
+                SortLabel.Text = FormLauncher.ContactEmail
                 ' An empty contact or customer value hides its paired control, so only the fields
                 ' that are filled in are shown.
-                If GetSortLabel().Text.Length = 0 Then
+                If SortLabel.Text.Length = 0 Then
                     SortLookup.Visible = False
                 End If
 
@@ -308,14 +308,14 @@ Partial Public NotInheritable Class EntryEditorForm2
                     PageBox.Visible = False
                 End If
 
-                GetBarButton01().Caption = FormLauncher.CustomerCode
-                If GetBarButton01().Caption.Length = 0 Then
-                    GetBarButton01().Visibility = BarItemVisibility.Never
+                BarButton01.Caption = FormLauncher.CustomerCode
+                If BarButton01.Caption.Length = 0 Then
+                    BarButton01.Visibility = BarItemVisibility.Never
                 End If
 
-                GetBarButton05().Caption = FormLauncher.CustomerName
-                If GetBarButton05().Caption.Length = 0 Then
-                    GetBarButton05().Visibility = BarItemVisibility.Never
+                BarButton05.Caption = FormLauncher.CustomerName
+                If BarButton05.Caption.Length = 0 Then
+                    BarButton05.Visibility = BarItemVisibility.Never
                 End If
 
                 ApplyFieldTags()
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' Both conditions are evaluated, and the submenu is shown only with a positive
                 ' PageSize and DataAccess.IsDirty True.
                 If FormLauncher.PageSize > 0 And DataAccess.IsDirty Then
-                    GetSubMenu1().Visibility = BarItemVisibility.Always
+                    SubMenu1.Visibility = BarItemVisibility.Always
                 End If
 
 
@@ -343,10 +343,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' loaded by its id.
                 If _isNewRecord Then
                     Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142996837))
-                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    CommandButton8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     ResetFilterLists()
                 Else
-                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    CommandButton8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     ShowRecord(_currentId)
                 End If
                 LockReadOnlyControls()
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' happen, and the cursor never stays on the WaitCursor set below.
             ApplyEditState(MainMenuHelper.IsConfigured)
             CType(ViewMenu, BarLinkContainerItem).ClearLinks()
-            TranslationModule.TranslateForm(Me, GetMainBarManager(), Nothing)
+            TranslationModule.TranslateForm(Me, MainBarManager, Nothing)
             Cursor = Cursors.Arrow
         End Try
     End Sub

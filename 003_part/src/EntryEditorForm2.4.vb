@@ -123,7 +123,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 LoadPrimaryData()
                 LoadSecondaryData()
                 GridHelper.ApplyColumnLayout(Me.MainGridView, Record2, StringList7)
-                GridHelper.ApplyColumnLayout(Me.GetDetailGridView, Record3, StringList14)
+                GridHelper.ApplyColumnLayout(Me.DetailGridView, Record3, StringList14)
 
                 ConfigureLookUps()
                 ConfigureGridColumns()
@@ -209,13 +209,13 @@ Partial Public NotInheritable Class EntryEditorForm2
             Me.MainGridView.Columns(CallerVerifier.GetString2(-1144117386)).Width = 70
             Me.MainGridView.Columns(CallerVerifier.GetString2(-1144117435)).Width = 100
 
-            Me.GetDetailGridView.Columns(CallerVerifier.GetString2(-1144101327)).Fixed = FixedStyle.Left
-            Me.GetDetailGridView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-            Me.GetDetailGridView.Columns(CallerVerifier.GetString2(-1144484059)).Width = 200
+            Me.DetailGridView.Columns(CallerVerifier.GetString2(-1144101327)).Fixed = FixedStyle.Left
+            Me.DetailGridView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+            Me.DetailGridView.Columns(CallerVerifier.GetString2(-1144484059)).Width = 200
 
             GridHelper.MakeColumnHeaderBold(Me.MainGridView, CallerVerifier.GetString2(-1144123753))
             GridHelper.MakeColumnHeaderBold(Me.MainGridView, CallerVerifier.GetString2(-1144117404))
-            GridHelper.MakeColumnHeaderBold(Me.GetDetailGridView, CallerVerifier.GetString2(-1144484059))
+            GridHelper.MakeColumnHeaderBold(Me.DetailGridView, CallerVerifier.GetString2(-1144484059))
             GridHelper.MakeColumnHeaderBold(Me.MainGridView, CallerVerifier.GetString2(-1144117398))
 
         Catch ex As System.Exception
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             DetailLookUp.Tag = CallerVerifier.GetString2(-1142104779) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143647695), String.Empty, False) & CallerVerifier.GetString2(-1142104402)
             GridHelper.BindRepositoryLookUpFromFile(DetailLookUp, DetailLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), String.Empty, False, 14)
             Me.GetDetailGrid.RepositoryItems.Add(DetailLookUp)
-            GetDetailGridView.Columns(CallerVerifier.GetString2(-1144484059)).ColumnEdit = DetailLookUp
+            DetailGridView.Columns(CallerVerifier.GetString2(-1144484059)).ColumnEdit = DetailLookUp
         Catch ex As System.Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144519356) + ex.Message.ToString, 10000)
         End Try

@@ -10,76 +10,76 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub ClearInputs()
         Try
             TextEdit32.Text = String.Empty
-            Text4.Text = String.Empty
+            Text4Edit.Text = String.Empty
             ' This field is not blanked. It is set to the current connection label.
-            GetText06().Text = FormLauncher.ConnectionLabel
-            CType(GetDate1(), TextEdit).Text = String.Empty
+            Text06.Text = FormLauncher.ConnectionLabel
+            CType(Date1, TextEdit).Text = String.Empty
             TextEdit23.Text = String.Empty
             TextEdit27.Text = String.Empty
-            Text5.Text = String.Empty
-            GetPaymentDayText().Text = String.Empty
-            GetManagerText().Text = String.Empty
+            Text5Edit.Text = String.Empty
+            PaymentDayText.Text = String.Empty
+            ManagerText.Text = String.Empty
             GetFilterComboBox().EditValue = String.Empty
-            GetNoteText().Text = String.Empty
-            GetSlipNumberText().Text = String.Empty
-            GetDescriptionText().Text = String.Empty
+            NoteText.Text = String.Empty
+            SlipNumberText.Text = String.Empty
+            DescriptionText.Text = String.Empty
             TextEdit45.Text = String.Empty
             TextEdit51.Text = String.Empty
-            GetTextEdit54().Text = String.Empty
-            Text3.Text = String.Empty
-            GetTaxNumberText().Text = String.Empty
-            Text2.Text = String.Empty
-            CType(GetEmailEdit(), TextEdit).Text = String.Empty
+            TextEdit54.Text = String.Empty
+            Text3Edit.Text = String.Empty
+            TaxNumberText.Text = String.Empty
+            Text2Edit.Text = String.Empty
+            CType(EmailEdit, TextEdit).Text = String.Empty
             FilterBox.Text = String.Empty
             customerLookUp.Text = String.Empty
-            GetNameText().Text = String.Empty
+            NameText.Text = String.Empty
             ' Lookups take DBNull.Value rather than an empty string, so they show no selection.
-            GetLookUp1().EditValue = DBNull.Value
-            GetLookUpEdit29().EditValue = DBNull.Value
-            GetLookUp12().EditValue = DBNull.Value
-            GetLookUp22().EditValue = DBNull.Value
-            GetLookUp4().EditValue = DBNull.Value
-            GetLookUp5().EditValue = DBNull.Value
-            GetLookUp3().EditValue = DBNull.Value
-            GetLookUp6().EditValue = DBNull.Value
-            GetComboBox4().EditValue = DBNull.Value
-            GetLookUp7().EditValue = DBNull.Value
-            GetStatusLookup().EditValue = DBNull.Value
-            GetAmountBox1().EditValue = DBNull.Value
+            LookUp1.EditValue = DBNull.Value
+            LookUpEdit29.EditValue = DBNull.Value
+            LookUp12.EditValue = DBNull.Value
+            LookUp22.EditValue = DBNull.Value
+            LookUp4.EditValue = DBNull.Value
+            LookUp5.EditValue = DBNull.Value
+            LookUp3.EditValue = DBNull.Value
+            LookUp6.EditValue = DBNull.Value
+            ComboBox4.EditValue = DBNull.Value
+            LookUp7.EditValue = DBNull.Value
+            StatusLookup.EditValue = DBNull.Value
+            AmountBox1.EditValue = DBNull.Value
             ComboBox2.EditValue = DBNull.Value
-            GetAmountBox2().EditValue = DBNull.Value
-            CategoryLookUp.EditValue = DBNull.Value
+            AmountBox2.EditValue = DBNull.Value
+            CategoryLookUpEdit.EditValue = DBNull.Value
             ' Numeric editors are reset to 0.0 rather than to empty or DBNull.
-            Text6.EditValue = 0.0
-            GetTextBox5().Text = String.Empty
-            GetOptionCheck().Checked = False
+            Text6Edit.EditValue = 0.0
+            TextBox5.Text = String.Empty
+            OptionCheck.Checked = False
             ' Some check boxes default to checked: this one and those at Check01, CheckBox1 and
             ' EnabledCheck.
-            GetCheckBox2().Checked = True
+            CheckBox2.Checked = True
             activeCheck.Checked = False
-            GetComboBox6().EditValue = DBNull.Value
-            GetTypeLookUp().EditValue = DBNull.Value
+            ComboBox6.EditValue = DBNull.Value
+            TypeLookUp.EditValue = DBNull.Value
             SortLookup.EditValue = DBNull.Value
             SortBox.Text = String.Empty
             PageBox.EditValue = 0.0
-            GetTotalEdit().EditValue = 0.0
-            GetCheck01().Checked = True
-            GetCreditText().Text = String.Empty
-            GetText04().Text = String.Empty
-            GetNumberText().Text = String.Empty
-            GetTextBox32().EditValue = 0.0
-            GetCheck02().Checked = False
+            TotalEdit.EditValue = 0.0
+            Check01.Checked = True
+            CreditText.Text = String.Empty
+            Text04.Text = String.Empty
+            NumberText.Text = String.Empty
+            TextBox32.EditValue = 0.0
+            Check02.Checked = False
             GetCheckBox1().Checked = True
             enabledCheck.Checked = True
-            GetTextBox2().Text = String.Empty
-            GetTextBox10().Text = String.Empty
+            TextBox2.Text = String.Empty
+            TextBox10.Text = String.Empty
             ' LookUp2 takes 0, not DBNull. LoadDefaults sets the same value for a new record.
-            GetLookUp2().EditValue = 0
-            GetTextBox6().Text = String.Empty
-            GetTextBox9().Text = String.Empty
-            GetTextBox8().Text = String.Empty
-            GetTextBox7().Text = String.Empty
-            GetVatLookUp().EditValue = DBNull.Value
+            LookUp2.EditValue = 0
+            TextBox6.Text = String.Empty
+            TextBox9.Text = String.Empty
+            TextBox8.Text = String.Empty
+            TextBox7.Text = String.Empty
+            VatLookUp.EditValue = DBNull.Value
             regionLookUp.EditValue = DBNull.Value
             ' This is cleared only after all the field resets, so the card starts out unmodified.
             _isDirty = False
@@ -100,16 +100,16 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _isNewRecord Then
                 ' The date editor is set through its TextEdit text, in the same way ClearInputs
                 ' blanks it.
-                CType(GetDate1(), TextEdit).Text = AppHelper.GetTodayShortDate()
-                GetLookUp7().EditValue = 1
-                GetStatusLookup().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
-                GetLookUp2().EditValue = 0
+                CType(Date1, TextEdit).Text = AppHelper.GetTodayShortDate()
+                LookUp7.EditValue = 1
+                StatusLookup.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
+                LookUp2.EditValue = 0
                 ' The region comes from Number3, which must already be set before this runs.
                 regionLookUp.EditValue = Number3
                 ' The setting lookup falls back to an empty string when the key is missing, and
                 ' that value is passed on as the lookup value.
-                GridHelper.SetLookUpEditValue(GetComboBox6(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
-                GridHelper.SetLookUpEditValue(GetTypeLookUp(), CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390300), String.Empty)), False)
+                GridHelper.SetLookUpEditValue(ComboBox6, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
+                GridHelper.SetLookUpEditValue(TypeLookUp, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390300), String.Empty)), False)
                 ' Bar captions are updated only after all the defaults are in place.
                 UpdateBarCaptions()
             End If
@@ -124,51 +124,51 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' </summary>
     Private Sub ApplyFieldTags()
         Try
-            GetLookUpEdit29().Tag = CallerVerifier.GetString2(-1144910145) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144910256), String.Empty, False) & CallerVerifier.GetString2(-1144910297)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit29(), CStr(GetLookUpEdit29().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118279), String.Empty, False, 12)
-            GetLookUp22().Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
-            GridHelper.BindLookUpFromFile(GetLookUp22(), CStr(GetLookUp22().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
-            GetLookUp1().Tag = CallerVerifier.GetString2(-1142120051) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143647265), String.Empty, False) & CallerVerifier.GetString2(-1142120136)
-            GridHelper.BindLookUpFromFile(GetLookUp1(), CStr(GetLookUp1().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144329715), String.Empty, False, 12)
-            GetLookUp4().Tag = CallerVerifier.GetString2(-1142120169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664605), String.Empty, False) & CallerVerifier.GetString2(-1142119788)
-            GridHelper.BindLookUpFromFile(GetLookUp4(), CStr(GetLookUp4().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142119853), String.Empty, False, 12)
-            GetLookUp5().Tag = CallerVerifier.GetString2(-1143634818) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664209), String.Empty, False) & CallerVerifier.GetString2(-1143634941)
-            GridHelper.BindLookUpFromFile(GetLookUp5(), CStr(GetLookUp5().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144265982), String.Empty, False, 12)
-            GetLookUp3().Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
-            GridHelper.BindLookUpFromFile(GetLookUp3(), CStr(GetLookUp3().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
+            LookUpEdit29.Tag = CallerVerifier.GetString2(-1144910145) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144910256), String.Empty, False) & CallerVerifier.GetString2(-1144910297)
+            GridHelper.BindLookUpFromFile(LookUpEdit29, CStr(LookUpEdit29.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118279), String.Empty, False, 12)
+            LookUp22.Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
+            GridHelper.BindLookUpFromFile(LookUp22, CStr(LookUp22.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
+            LookUp1.Tag = CallerVerifier.GetString2(-1142120051) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143647265), String.Empty, False) & CallerVerifier.GetString2(-1142120136)
+            GridHelper.BindLookUpFromFile(LookUp1, CStr(LookUp1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144329715), String.Empty, False, 12)
+            LookUp4.Tag = CallerVerifier.GetString2(-1142120169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664605), String.Empty, False) & CallerVerifier.GetString2(-1142119788)
+            GridHelper.BindLookUpFromFile(LookUp4, CStr(LookUp4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142119853), String.Empty, False, 12)
+            LookUp5.Tag = CallerVerifier.GetString2(-1143634818) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143664209), String.Empty, False) & CallerVerifier.GetString2(-1143634941)
+            GridHelper.BindLookUpFromFile(LookUp5, CStr(LookUp5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144265982), String.Empty, False, 12)
+            LookUp3.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
+            GridHelper.BindLookUpFromFile(LookUp3, CStr(LookUp3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
             ' ComboBox4, AmountBox1, ComboBox2 and AmountBox2 share the same tag text and the same
             ' bind arguments. A change to one of them must be made to all four.
-            GetComboBox4().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
-            GridHelper.BindLookUpFromFile(GetComboBox4(), CStr(GetComboBox4().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
-            GetAmountBox1().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
-            GridHelper.BindLookUpFromFile(GetAmountBox1(), CStr(GetAmountBox1().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            ComboBox4.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(ComboBox4, CStr(ComboBox4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            AmountBox1.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(AmountBox1, CStr(AmountBox1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
             ComboBox2.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
             GridHelper.BindLookUpFromFile(ComboBox2, CStr(ComboBox2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
-            GetAmountBox2().Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
-            GridHelper.BindLookUpFromFile(GetAmountBox2(), CStr(GetAmountBox2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
-            GetLookUp6().Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(GetLookUp6(), CStr(GetLookUp6().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            AmountBox2.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(AmountBox2, CStr(AmountBox2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            LookUp6.Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(LookUp6, CStr(LookUp6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             ' These two tags interleave translated captions with fixed text, rather than using
             ' FormatLabelText.
-            GetLookUp7().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144912319)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980679)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980684)) & CallerVerifier.GetString2(-1142980707) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980749)) & CallerVerifier.GetString2(-1142980794)
-            GridHelper.BindLookUpFromFile(GetLookUp7(), CStr(GetLookUp7().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetStatusLookup().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
-            GridHelper.BindLookUpFromFile(GetStatusLookup(), CStr(GetStatusLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetLookUp2().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635381)) & CallerVerifier.GetString2(-1143634960) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635071)) & CallerVerifier.GetString2(-1143635082) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635116)) & CallerVerifier.GetString2(-1144909988)
-            GridHelper.BindLookUpFromFile(GetLookUp2(), CStr(GetLookUp2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            LookUp7.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144912319)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980679)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980684)) & CallerVerifier.GetString2(-1142980707) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980749)) & CallerVerifier.GetString2(-1142980794)
+            GridHelper.BindLookUpFromFile(LookUp7, CStr(LookUp7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            StatusLookup.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
+            GridHelper.BindLookUpFromFile(StatusLookup, CStr(StatusLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            LookUp2.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635381)) & CallerVerifier.GetString2(-1143634960) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635071)) & CallerVerifier.GetString2(-1143635082) & TranslationModule.Translate(CallerVerifier.GetString2(-1143635116)) & CallerVerifier.GetString2(-1144909988)
+            GridHelper.BindLookUpFromFile(LookUp2, CStr(LookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
             SortLookup.Tag = CallerVerifier.GetString2(-1142119459) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895080), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
             GridHelper.BindLookUpFromFile(SortLookup, CStr(SortLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
-            GetLookUp12().Tag = CallerVerifier.GetString2(-1143635169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144441745), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
-            GridHelper.BindLookUpFromFile(GetLookUp12(), CStr(GetLookUp12().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
-            GetComboBox6().Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
-            GridHelper.BindLookUpFromFile(GetComboBox6(), CStr(GetComboBox6().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
-            GetTypeLookUp().Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
-            GridHelper.BindLookUpFromFile(GetTypeLookUp(), CStr(GetTypeLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
+            LookUp12.Tag = CallerVerifier.GetString2(-1143635169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144441745), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
+            GridHelper.BindLookUpFromFile(LookUp12, CStr(LookUp12.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
+            ComboBox6.Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
+            GridHelper.BindLookUpFromFile(ComboBox6, CStr(ComboBox6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
+            TypeLookUp.Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
+            GridHelper.BindLookUpFromFile(TypeLookUp, CStr(TypeLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
             customerLookUp.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
             GridHelper.BindLookUpFromFile(customerLookUp, CStr(customerLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
             ' VatLookUp and RegionLookUp use a fixed tag with no label formatting.
-            GetVatLookUp().Tag = CallerVerifier.GetString2(-1143365955)
-            GridHelper.BindLookUpFromFile(GetVatLookUp(), CStr(GetVatLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            VatLookUp.Tag = CallerVerifier.GetString2(-1143365955)
+            GridHelper.BindLookUpFromFile(VatLookUp, CStr(VatLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
             regionLookUp.Tag = CallerVerifier.GetString2(-1143634458)
             GridHelper.BindLookUpFromFile(regionLookUp, CStr(regionLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
         Catch ex As Exception
@@ -223,17 +223,17 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub LockReadOnlyControls()
         Try
             If DataImportHelper.GetSyncState() Or WinScpTransfer.DefaultSettings.TransferMode = 2 Then
-                GetSimpleButton31().Enabled = False
-                GetSimpleButton34().Enabled = False
+                SimpleButton31.Enabled = False
+                SimpleButton34.Enabled = False
                 Button5.Enabled = False
                 Button32.Enabled = False
-                GetActionButton5().Enabled = False
+                ActionButton5.Enabled = False
                 Button2.Enabled = False
                 Button3.Enabled = False
                 Button42.Enabled = False
-                GetActionButton4().Enabled = False
-                GetExtraButton1().Enabled = False
-                GetExtraButton2().Enabled = False
+                ActionButton4.Enabled = False
+                ExtraButton1.Enabled = False
+                ExtraButton2.Enabled = False
             End If
         Catch ex As Exception
         End Try
@@ -250,25 +250,25 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             Dim m As Integer, j As Integer
             ' Loops over data rows only, up to DataRowCount - 1.
-            For m = 0 To GetEntryView().DataRowCount - 1
-                _currentRow = GetEntryView().GetDataRow(m)
+            For m = 0 To MainGridView.DataRowCount - 1
+                _currentRow = MainGridView.GetDataRow(m)
                 ' For a new record, every row is handled as added whatever its RowState is, so all
                 ' detail rows get written.
                 If _currentRow.RowState <> DataRowState.Unchanged Or _isNewRecord Then
                     If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
                         ' StringList7 and StringList4 are refilled for each row before a statement
                         ' is built from them.
-                        GridHelper.GetRowValuesByFields(GetEntryView(), m, StringList7, StringList4)
-                        StringList8.Add(GridHelper.BuildUpdateScript(GetEntryView(), Text7, Text12, Record2, StringList7, StringList4, StringList9, StringList10, False))
+                        GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
+                        StringList8.Add(GridHelper.BuildUpdateScript(MainGridView, Text7, Text12, Record2, StringList7, StringList4, StringList9, StringList10, False))
                     ElseIf _currentRow.RowState = DataRowState.Modified And _isNewRecord = False Then
                         ' For a modified row, StringList5 is first filled from the reader using
                         ' the key held in column Text12. The statement built next depends on that
                         ' list. The key cell is converted with CInt, and if that throws, the whole
                         ' loop ends. Any statements added up to that point stay in StringList8.
-                        DataAccess2.FillListFromReader(StringList5, Text8, StringList7, Text12, CInt(GetEntryView().GetRowCellValue(m, GetEntryView().Columns.ColumnByFieldName(Text12))), String.Empty, 10)
-                        GridHelper.GetRowValuesByFields(GetEntryView(), m, StringList7, StringList4)
+                        DataAccess2.FillListFromReader(StringList5, Text8, StringList7, Text12, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(Text12))), String.Empty, 10)
+                        GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
 
-                        StringList8.Add(GridHelper.BuildInsertScript(GetEntryView(), Text7, Text12, CInt(GetEntryView().GetRowCellValue(m, GetEntryView().Columns.ColumnByFieldName(Text12))), Record2, StringList7, StringList5, StringList4, False))
+                        StringList8.Add(GridHelper.BuildInsertScript(MainGridView, Text7, Text12, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(Text12))), Record2, StringList7, StringList5, StringList4, False))
                     End If
                 End If
             Next

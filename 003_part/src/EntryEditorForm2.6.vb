@@ -20,23 +20,23 @@ Partial Public NotInheritable Class EntryEditorForm2
         'sviluppo dei comandi SQL per il salvataggio del dettaglio
         Try
             Dim rowIndex As Integer
-            For rowIndex = 0 To GetDetailGridView().DataRowCount - 1
-                _currentRow = GetDetailGridView().GetDataRow(rowIndex)
+            For rowIndex = 0 To DetailGridView.DataRowCount - 1
+                _currentRow = DetailGridView.GetDataRow(rowIndex)
                 ' VB Or evaluates both sides. For a new record every row enters here, Unchanged
                 ' ones included, and the next test sends all of them down the Added branch.
                 If _currentRow.RowState <> System.Data.DataRowState.Unchanged Or _isNewRecord Then
                     If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
                         'nuovo arrivato
-                        GridHelper.GetRowValuesByFields(GetDetailGridView(), rowIndex, StringList14, StringList11)
-                        StringList8.Add(GridHelper.BuildUpdateScript(GetDetailGridView(), Text13, Text18, Record3, StringList14, StringList11, StringList15, StringList16, False))
+                        GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
+                        StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, Text13, Text18, Record3, StringList14, StringList11, StringList15, StringList16, False))
                     ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
                         ' The key comes from the column named by Text18 and goes through CInt. A
                         ' DBNull key throws, and the empty Catch then stops the loop with only the
                         ' statements built so far in StringList8.
-                        DataAccess2.FillControlsFromReader(StringList12, Text14, Text18, CInt(GetDetailGridView().GetRowCellValue(rowIndex, GetDetailGridView().Columns.ColumnByFieldName(Text18))),
+                        DataAccess2.FillControlsFromReader(StringList12, Text14, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
                                 String.Empty, 10, Nothing)
-                        GridHelper.GetRowValuesByFields(GetDetailGridView(), rowIndex, StringList14, StringList11)
-                        StringList8.Add(GridHelper.BuildInsertScript(GetDetailGridView(), Text13, Text18, CInt(GetDetailGridView().GetRowCellValue(rowIndex, GetDetailGridView().Columns.ColumnByFieldName(Text18))),
+                        GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
+                        StringList8.Add(GridHelper.BuildInsertScript(DetailGridView, Text13, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
                                          Record3, StringList14, StringList12, StringList11, False))
                     End If
                 End If
@@ -56,10 +56,10 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' CloseEditor commits an open cell edit before UpdateCurrentRow posts the row. The And
             ' below evaluates both calls, so both views post their row even when the first one
             ' fails; the save runs only if both succeed.
-            GetDetailGridView().CloseEditor()
+            DetailGridView.CloseEditor()
             MainGridView.CloseEditor()
             'salvo la riga attuale (UpdateCurrentRow)
-            If MainGridView.UpdateCurrentRow() = True And GetDetailGridView().UpdateCurrentRow() = True Then
+            If MainGridView.UpdateCurrentRow() = True And DetailGridView.UpdateCurrentRow() = True Then
                 If TrySave(False) = True Then
                     _isDirty = False
                     If (ServiceRegistry.GetSlot15() IsNot Nothing) Then
@@ -100,14 +100,14 @@ Partial Public NotInheritable Class EntryEditorForm2
             If detailCount = 0 Then
                 'documento non precaricato
                 'chiave documento vuota (testa!)
-                If GetCodeText().Text.Length = 0 Then
+                If CodeText.Text.Length = 0 Then
                     SaveRecord(_currentId, CallerVerifier.GetString2(-1142119340), CallerVerifier.GetString2(-1144104199), CallerVerifier.GetString2(-1144104199), CallerVerifier.GetString2(-1144104199),
                                String.Empty, String.Empty, String.Empty, String.Empty, False, True)
                     'assegno nuovamente la chiave
-                    GridHelper.RefreshLookUpValue(CategoryLookUp)
+                    GridHelper.RefreshLookUpValue(CategoryLookUpEdit)
                     ' The lookup is reloaded just before the assignment so the value written by
                     ' SaveRecord can be among its items.
-                    CategoryLookUp.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+                    CategoryLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
                 End If
 
             ElseIf headerCount = 0 And detailCount > 0 Then
@@ -119,9 +119,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Dim message As String = String.Empty
                 Dim affected As Integer = 0
                 DataAccess2.ExecuteNonQueryWithProgress(query, message, affected, 30)
-                GridHelper.RefreshLookUpValue(CategoryLookUp)
+                GridHelper.RefreshLookUpValue(CategoryLookUpEdit)
                 ' EditValue gets detailCount, the same number used in the statement above.
-                CategoryLookUp.EditValue = detailCount
+                CategoryLookUpEdit.EditValue = detailCount
             End If
 
         Catch exc As Exception
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             ' The button stays disabled until the Finally block, which runs on every exit,
             ' including the early Returns.
-            GetCommandButton8().Enabled = False
+            CommandButton8.Enabled = False
 
             '[verifica campi]
             '-----------------
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' With Flag5 set the category is cleared and no detail statements are built below;
                 ' only the final statement goes into the batch.
                 If Flag5 Then
-                    CategoryLookUp.EditValue = DBNull.Value
+                    CategoryLookUpEdit.EditValue = DBNull.Value
                 End If
                 '----------------------------------------------------------------------------
                 'genero il comando SQL e lo aggiungo al comando per la collection padre+dett
@@ -223,8 +223,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                         DataTable1 = CType(MainGridView.GridControl.DataSource, DataTable)
                         DataTable1.AcceptChanges()
                     End If
-                    If GetDetailGridView().GridControl.DataSource IsNot Nothing Then
-                        DataTable1 = CType(GetDetailGridView().GridControl.DataSource, DataTable)
+                    If DetailGridView.GridControl.DataSource IsNot Nothing Then
+                        DataTable1 = CType(DetailGridView.GridControl.DataSource, DataTable)
                         DataTable1.AcceptChanges()
                     End If
 
@@ -233,10 +233,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                     ' RowState.
                     _isNewRecord = False
                     'reimposto le caption e i messaggi
-                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    CommandButton8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     Flag10 = CBool(AppHelper.GetPasswordPolicyFlag(MainMenuHelper.PolicyEnabled, Not (GetCheckBox1().Checked)))
                     ' When Flag10 is True the title leaves out the text of GetTextEdit23.
-                    Text = CStr(TranslationModule.Translate(CallerVerifier.GetString2(-1143016946)) & Text4.Text & CallerVerifier.GetString2(-1144120496) & IIf(Flag10 = True, String.Empty, TextEdit23.Text))
+                    Text = CStr(TranslationModule.Translate(CallerVerifier.GetString2(-1143016946)) & Text4Edit.Text & CallerVerifier.GetString2(-1144120496) & IIf(Flag10 = True, String.Empty, TextEdit23.Text))
                     MainMenuHelper.WriteLog(1, TextEdit23.Text)
 
                     ResetFilterLists()
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Catch
             Return False
         Finally
-            GetCommandButton8().Enabled = True
+            CommandButton8.Enabled = True
         End Try
 
     End Function
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             '[controllo dati] 
             '-------------------
-            If IsDate(GetDate1().EditValue) = False Then
+            If IsDate(Date1.EditValue) = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251103)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -320,17 +320,17 @@ Partial Public NotInheritable Class EntryEditorForm2
             '---------------------------
             If Not CBool(AppHelper.CheckTextRequired(TextEdit23, CallerVerifier.GetString2(-1144148153))) Then Return False
 
-            If Not CBool(AppHelper.CheckTextRequired(Text4, CallerVerifier.GetString2(-1144246835))) Then Return False
+            If Not CBool(AppHelper.CheckTextRequired(Text4Edit, CallerVerifier.GetString2(-1144246835))) Then Return False
 
             ' This runs after the required-text check, so a value equal to the unfilled mask
             ' passes here and the field is cleared.
-            If Not MatchesEditMask(Text4.Properties.Mask.EditMask, CStr(Text4.EditValue)) Then
+            If Not MatchesEditMask(Text4Edit.Properties.Mask.EditMask, CStr(Text4Edit.EditValue)) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144250693)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
 
             ' GetLookUp22 is checked only when GetCodeText holds text.
-            If GetCodeText().Text.Length > 0 And Not GridHelper.ValidateLookUpEdit(GetLookUp22(), String.Empty, False, False) Then
+            If CodeText.Text.Length > 0 And Not GridHelper.ValidateLookUpEdit(LookUp22, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142995187)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -339,15 +339,15 @@ Partial Public NotInheritable Class EntryEditorForm2
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142118671)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetLookUpEdit29(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(LookUpEdit29, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142994778)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetLookUp6(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(LookUp6, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142118732)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(GetStatusLookup(), String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(StatusLookup, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142994831)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' True.
             Dim emptyPattern As String = editMask.Replace("L"c, "_"c).Replace("0"c, "_"c)
             If emptyPattern = value Then
-                Text4.EditValue = String.Empty
+                Text4Edit.EditValue = String.Empty
                 Return True
             End If
             ' One mask symbol needs a numeric character, one is skipped and one needs a letter.
@@ -560,8 +560,8 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ShowLookupDialog(ByVal sender As Object, ByVal e As System.EventArgs)
         ' A DBNull selection is passed as "0".
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142995219)), CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144118279)), GetLookUpEdit29(), 350, 600,
-                   CStr(IIf(IsDBNull(GetLookUpEdit29().EditValue), 0, GetLookUpEdit29().EditValue)),
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142995219)), CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144118279)), LookUpEdit29, 350, 600,
+                   CStr(IIf(IsDBNull(LookUpEdit29.EditValue), 0, LookUpEdit29.EditValue)),
                    Nothing, 33)
     End Sub
 
@@ -572,9 +572,9 @@ Partial Public NotInheritable Class EntryEditorForm2
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144672996)) Then
 
                 ' This is -1 when EditValue cannot be read as an integer.
-                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(GetLookUp22().EditValue, -1)
+                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(LookUp22.EditValue, -1)
 
-                Dim jolly As New RecordListForm9(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144328330)), CStr(selectedId), True, True, True, GetLookUp22())
+                Dim jolly As New RecordListForm9(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144328330)), CStr(selectedId), True, True, True, LookUp22)
 
                 ' As an owned form, the window closes and minimizes with this form.
                 Me.AddOwnedForm(jolly)
@@ -585,8 +585,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub ShowDetailLookup(ByVal sender As Object, ByVal e As System.EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118829)), CallerVerifier.GetString2(-1143647265), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142118906)), GetLookUp1(), 350, 600,
-         CStr(IIf(IsDBNull(GetLookUp1().EditValue), 0, GetLookUp1().EditValue)),
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118829)), CallerVerifier.GetString2(-1143647265), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142118906)), LookUp1, 350, 600,
+         CStr(IIf(IsDBNull(LookUp1.EditValue), 0, LookUp1.EditValue)),
          Nothing, 36)
     End Sub
 

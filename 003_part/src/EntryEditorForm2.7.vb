@@ -47,8 +47,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' only when none exists.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) Then
                 ' -1 is passed as the fallback when the lookup value cannot be read as an integer.
-                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(GetLookUp3().EditValue, -1)
-                Dim childForm As New RecordGridForm17(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143687366)), selectedId, True, True, True, GetLookUp3(), Nothing)
+                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(LookUp3.EditValue, -1)
+                Dim childForm As New RecordGridForm17(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143687366)), selectedId, True, True, True, LookUp3, Nothing)
                 ' As an owned form the child is minimized and closed together with this form.
                 Me.AddOwnedForm(childForm)
                 childForm.Show()
@@ -58,13 +58,13 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub ShowCurrentReport(sender As Object, e As EventArgs)
-        ' A DBNull lookup value is passed as 0; IIf evaluates both branches, so GetLookUp4() is
+        ' A DBNull lookup value is passed as 0; IIf evaluates both branches, so LookUp4 is
         ' called twice.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118407)), CallerVerifier.GetString2(-1143664605), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143664629)), GetLookUp4(), 350, 600, IIf(IsDBNull(GetLookUp4().EditValue), 0, GetLookUp4().EditValue), Nothing, 38)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1142118407)), CallerVerifier.GetString2(-1143664605), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143664629)), LookUp4, 350, 600, IIf(IsDBNull(LookUp4.EditValue), 0, LookUp4.EditValue), Nothing, 38)
     End Sub
 
     Private Sub ShowAlternateReport(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143633778)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), GetLookUp5(), 350, 600, IIf(IsDBNull(GetLookUp5().EditValue), 0, GetLookUp5().EditValue), Nothing, 37)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143633778)), CallerVerifier.GetString2(-1143664209), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144265982)), LookUp5, 350, 600, IIf(IsDBNull(LookUp5.EditValue), 0, LookUp5.EditValue), Nothing, 37)
     End Sub
 
     Private Sub ShowItemCount(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub ShowRecordInfo(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        If _currentId > 0 Then FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142118500)) & Text4.Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, False, False, False, False, True)
+        If _currentId > 0 Then FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142118500)) & Text4Edit.Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, False, False, False, False, True)
     End Sub
 
     Private Sub OpenEntryEditor(sender As Object, e As EventArgs)
@@ -82,8 +82,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' to build.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144859187)) Then
-                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(GetLookUp6().EditValue, -1)
-                Dim childForm As New InvoiceEditForm(CallerVerifier.GetString2(-1144340747), CallerVerifier.GetString2(-1144101327), String.Empty, selectedId, True, True, True, GetLookUp6(), False)
+                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(LookUp6.EditValue, -1)
+                Dim childForm As New InvoiceEditForm(CallerVerifier.GetString2(-1144340747), CallerVerifier.GetString2(-1144101327), String.Empty, selectedId, True, True, True, LookUp6, False)
                 Me.AddOwnedForm(childForm)
                 childForm.Show()
             End If
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub ShowCostReport(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GetComboBox4(), 350, 600, IIf(IsDBNull(GetComboBox4().EditValue), 0, GetComboBox4().EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), ComboBox4, 350, 600, IIf(IsDBNull(ComboBox4.EditValue), 0, ComboBox4.EditValue), Nothing, 70)
     End Sub
 
     ''' <summary>
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub CopyCurrentText(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(Text3.Text)
+        AppHelper.OpenFileWithSplash(Text3Edit.Text)
     End Sub
 
     Public Sub LoadEarliestDate()
@@ -153,11 +153,11 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' A value still equal to the start value means no query returned a date that replaced
             ' it; the colour tells the two cases apart.
             If earliestDate = CDate(CallerVerifier.GetString2(-1144842496)) Then
-                GetDate01().BackColor = System.Drawing.Color.AliceBlue
+                Date01.BackColor = System.Drawing.Color.AliceBlue
             Else
-                GetDate01().BackColor = System.Drawing.Color.Azure
+                Date01.BackColor = System.Drawing.Color.Azure
             End If
-            GetDate01().EditValue = earliestDate
+            Date01.EditValue = earliestDate
         Catch
         End Try
     End Sub
@@ -186,11 +186,11 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' A value still equal to the start value means no query returned a date that replaced
             ' it; the colour tells the two cases apart.
             If latestDate = CDate(CallerVerifier.GetString2(-1144841779)) Then
-                GetDate02().BackColor = System.Drawing.Color.AliceBlue
+                Date02.BackColor = System.Drawing.Color.AliceBlue
             Else
-                GetDate02().BackColor = System.Drawing.Color.Azure
+                Date02.BackColor = System.Drawing.Color.Azure
             End If
-            GetDate02().EditValue = latestDate
+            Date02.EditValue = latestDate
         Catch
         End Try
     End Sub
@@ -202,34 +202,34 @@ Partial Public NotInheritable Class EntryEditorForm2
             If Flag6 Then Exit Sub
             ' Date02 is passed before Date01 here and in every query below; keep that order when
             ' changing any of these calls.
-            Me.Text9.EditValue = SalesReports.GetCombinedTotal(_currentId, AppHelper.FormatQuotedDate(GetDate02().Text), AppHelper.FormatQuotedDate(GetDate01().Text))
-            Me.Text7.EditValue = SalesReports.GetRoundedRawTotal(_currentId, AppHelper.FormatQuotedDate(GetDate02().Text), AppHelper.FormatQuotedDate(GetDate01().Text))
+            Me.Text9Edit.EditValue = SalesReports.GetCombinedTotal(_currentId, AppHelper.FormatQuotedDate(Date02.Text), AppHelper.FormatQuotedDate(Date01.Text))
+            Me.Text7Edit.EditValue = SalesReports.GetRoundedRawTotal(_currentId, AppHelper.FormatQuotedDate(Date02.Text), AppHelper.FormatQuotedDate(Date01.Text))
             ' Reference is Text9 minus Text7, e.g. 100 combined and 80 raw give 20.
-            Me.GetReferenceBox().EditValue = Me.Text9.EditValue - Me.Text7.EditValue
+            Me.ReferenceBox.EditValue = Me.Text9Edit.EditValue - Me.Text7Edit.EditValue
 
             ' Both queries differ only in their leading text; they share the same date bounds, so
             ' Description and Code cover one period.
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142117475) & _currentId.ToString() & CallerVerifier.GetString2(-1142117554) & AppHelper.FormatQuotedDate(GetDate02().Text) & CallerVerifier.GetString2(-1141979069) & AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1144148117)) & CallerVerifier.GetString2(-1141979099) & AppHelper.FormatQuotedDate(GetDate01().Text) & CallerVerifier.GetString2(-1144051193)
-            GetDescriptionBox().EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142117475) & _currentId.ToString() & CallerVerifier.GetString2(-1142117554) & AppHelper.FormatQuotedDate(Date02.Text) & CallerVerifier.GetString2(-1141979069) & AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1144148117)) & CallerVerifier.GetString2(-1141979099) & AppHelper.FormatQuotedDate(Date01.Text) & CallerVerifier.GetString2(-1144051193)
+            DescriptionBox.EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142117590) & _currentId.ToString() & CallerVerifier.GetString2(-1142117554) & AppHelper.FormatQuotedDate(GetDate02().Text) & CallerVerifier.GetString2(-1141979069) & AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1144148117)) & CallerVerifier.GetString2(-1141979099) & AppHelper.FormatQuotedDate(GetDate01().Text) & CallerVerifier.GetString2(-1144051193)
-            GetCodeBox().EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142117590) & _currentId.ToString() & CallerVerifier.GetString2(-1142117554) & AppHelper.FormatQuotedDate(Date02.Text) & CallerVerifier.GetString2(-1141979069) & AppHelper.WrapWithMarkers(CallerVerifier.GetString2(-1144148117)) & CallerVerifier.GetString2(-1141979099) & AppHelper.FormatQuotedDate(Date01.Text) & CallerVerifier.GetString2(-1144051193)
+            CodeBox.EditValue = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
 
             ' Amount is Description minus Code, and Text8 adds Reference to it, e.g. 50 - 30 = 20,
             ' then 20 + 20 = 40.
-            Me.GetAmountBox().EditValue = Me.GetDescriptionBox().EditValue - Me.GetCodeBox().EditValue
-            Me.Text8.EditValue = Me.GetAmountBox().EditValue + Me.GetReferenceBox().EditValue
+            Me.AmountBox.EditValue = Me.DescriptionBox.EditValue - Me.CodeBox.EditValue
+            Me.Text8Edit.EditValue = Me.AmountBox.EditValue + Me.ReferenceBox.EditValue
 
-            GetLastDateBox().Text = AppHelper.FormatDateOrEmpty(DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1142117606) & _currentId.ToString() & CallerVerifier.GetString2(-1144100262)))
-            GetQuantityBox().Text = AppHelper.FormatDateOrEmpty(SalesReports.GetEarliestEventDate(_currentId, String.Empty, String.Empty))
-            GetNoteBox().Text = AppHelper.FormatDateOrEmpty(SalesReports.GetEarliestCycleDate(_currentId, String.Empty, String.Empty))
+            LastDateBox.Text = AppHelper.FormatDateOrEmpty(DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1142117606) & _currentId.ToString() & CallerVerifier.GetString2(-1144100262)))
+            QuantityBox.Text = AppHelper.FormatDateOrEmpty(SalesReports.GetEarliestEventDate(_currentId, String.Empty, String.Empty))
+            NoteBox.Text = AppHelper.FormatDateOrEmpty(SalesReports.GetEarliestCycleDate(_currentId, String.Empty, String.Empty))
 
         Catch
         Finally
             ' Setting the flag even on failure means a failed calculation is not retried on the
             ' next call; only RecalculateOnActivate and LoadTabData clear it.
             Flag6 = True
-            GetTotalsPanel().Refresh()
+            TotalsPanel.Refresh()
         End Try
     End Sub
 
@@ -286,10 +286,10 @@ Partial Public NotInheritable Class EntryEditorForm2
         If _currentId > 0 Then
             ' Empty dates are filled from the database first so the preview query gets a real
             ' period.
-            If GetDate02().Text.Length = 0 Then
+            If Date02.Text.Length = 0 Then
                 LoadDateRange(Nothing, Nothing)
             End If
-            FormLauncher.ShowReportPreview2(Me, CallerVerifier.GetString2(-1142117213) & AppHelper.FormatQuotedDate(GetDate02().Text) & CallerVerifier.GetString2(-1144807920) & AppHelper.FormatQuotedDate(GetDate01().Text) & CallerVerifier.GetString2(-1142117242) & _currentId.ToString() & CallerVerifier.GetString2(-1144100262), CallerVerifier.GetString2(-1144847381), String.Empty)
+            FormLauncher.ShowReportPreview2(Me, CallerVerifier.GetString2(-1142117213) & AppHelper.FormatQuotedDate(Date02.Text) & CallerVerifier.GetString2(-1144807920) & AppHelper.FormatQuotedDate(Date01.Text) & CallerVerifier.GetString2(-1142117242) & _currentId.ToString() & CallerVerifier.GetString2(-1144100262), CallerVerifier.GetString2(-1144847381), String.Empty)
         End If
     End Sub
 
@@ -300,10 +300,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661355)) Then
                     ' The child form receives the date controls, so they are filled first when
                     ' still empty.
-                    If GetDate02().Text.Length = 0 Then
+                    If Date02.Text.Length = 0 Then
                         LoadDateRange(Nothing, Nothing)
                     End If
-                    Dim childForm As New ReportParametersForm2(_currentId, GetDate02(), GetDate01(), False)
+                    Dim childForm As New ReportParametersForm2(_currentId, Date02, Date01, False)
                     Me.AddOwnedForm(childForm)
                     childForm.Show()
                 End If
@@ -319,10 +319,10 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _currentId > 0 Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661367)) Then
-                    If GetDate02().Text.Length = 0 Then
+                    If Date02.Text.Length = 0 Then
                         LoadDateRange(Nothing, Nothing)
                     End If
-                    Dim childForm As New DateRangeReportForm2(_currentId, GetDate02(), GetDate01())
+                    Dim childForm As New DateRangeReportForm2(_currentId, Date02, Date01)
                     Me.AddOwnedForm(childForm)
                     childForm.Show()
                 End If
@@ -338,10 +338,10 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _currentId > 0 Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661411)) Then
-                    If GetDate02().Text.Length = 0 Then
+                    If Date02.Text.Length = 0 Then
                         LoadDateRange(Nothing, Nothing)
                     End If
-                    Dim childForm As New ReportParametersForm6(_currentId, GetDate02(), GetDate01())
+                    Dim childForm As New ReportParametersForm6(_currentId, Date02, Date01)
                     Me.AddOwnedForm(childForm)
                     childForm.Show()
                 End If
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub AddNewDetailRow(sender As Object, e As EventArgs)
-        GetDetailGridView().AddNewRow()
+        DetailGridView.AddNewRow()
     End Sub
 
     Private Sub SaveMainGridRow(sender As Object, e As EventArgs)
@@ -432,8 +432,8 @@ Partial Public NotInheritable Class EntryEditorForm2
         If _currentId = 0 Then
             SaveChanges(Nothing, Nothing)
         Else
-            GetDetailGridView().CloseEditor()
-            If GetDetailGridView().UpdateCurrentRow() Then
+            DetailGridView.CloseEditor()
+            If DetailGridView.UpdateCurrentRow() Then
                 SaveDetailGrid(True)
             End If
         End If
@@ -443,7 +443,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             ' Mirrors SaveMainGrid with the detail grid's lists; StringList13 and Text18 are the
             ' pair the delete handlers use.
-            If GridHelper.SaveModifiedGridRows(Me, GetDetailGridView(), Text13, Text14, Text18, Record3, StringList14, StringList12, StringList13, StringList15, StringList16, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, DetailGridView, Text13, Text14, Text18, Record3, StringList14, StringList12, StringList13, StringList15, StringList16, False) Then
                 If reload Then
                     ' The detail grid reloads only its own data, not the status tag or identifier
                     ' field.
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub DeleteDetailGridRows(sender As Object, e As EventArgs)
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(GetDetailGridView(), StringList13, Text18)
+                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, Text18)
             End If
         Catch
         End Try
@@ -498,7 +498,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(GetDetailGridView(), StringList13, Text18)
+                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, Text18)
             End If
         End If
     End Sub

@@ -56,10 +56,10 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The error icon is set but Cancel is reset to False, so the entry is flagged without
             ' keeping focus in the field.
             If e.Cancel = True Then
-                GetValidationProvider().SetError(Text4, TranslationModule.Translate(CallerVerifier.GetString2(-1142116998)))
+                ValidationProvider.SetError(Text4Edit, TranslationModule.Translate(CallerVerifier.GetString2(-1142116998)))
                 e.Cancel = False
             Else
-                GetValidationProvider().SetError(Text4, String.Empty)
+                ValidationProvider.SetError(Text4Edit, String.Empty)
             End If
         Catch ex As Exception
         End Try
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' field is cleared.
             Dim sampleString As String = inputStr.Replace("L"c, "_"c).Replace("0"c, "_"c)
             If sampleString = editMask Then
-                Text4.EditValue = String.Empty
+                Text4Edit.EditValue = String.Empty
                 isValid = True
                 Return isValid
             End If
@@ -147,53 +147,53 @@ Partial Public NotInheritable Class EntryEditorForm2
         Dim originalNumber As String
         Dim Length, combinationLength As Integer
         Try
-            Dim customerNoMasked As String = Text4.Properties.Mask.EditMask.ToString.Replace(CallerVerifier.GetString2(-1144032423), String.Empty)
+            Dim customerNoMasked As String = Text4Edit.Properties.Mask.EditMask.ToString.Replace(CallerVerifier.GetString2(-1144032423), String.Empty)
             If customerNoMasked.Length = 0 Then
                 ' Without an edit mask the next number is derived from the stored codes.
-                If Text4.Text.Length > 0 Then
+                If Text4Edit.Text.Length > 0 Then
                     newnumber = 0
                     Try
                         ' Both branches build the same query text; only the connection it runs on
                         ' differs.
                         If DataAccess.IsDirty Then
-                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & Text4.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
+                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & Text4Edit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
                             originalNumber = DataAccess.QueryStringOnConnection(DataAccess.ControlTypeName, DataAccess.Connection)
                             ' No stored code for the prefix shows an alert and keeps the typed
                             ' text unchanged.
                             If originalNumber = String.Empty Then
-                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), Text4.Text), 10000)
-                                Return Text4.Text
+                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), Text4Edit.Text), 10000)
+                                Return Text4Edit.Text
                             End If
                             ' A stored code shorter than the typed prefix throws here, and the
                             ' catch below returns an empty string.
-                            Dim newCode As String = originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length)
+                            Dim newCode As String = originalNumber.Substring(Text4Edit.Text.Length, originalNumber.Length - Text4Edit.Text.Length)
                             ' A suffix that does not parse as a number shows an alert and keeps
                             ' the typed text.
                             If Long.TryParse(newCode, newnumber) = False Then
                                 GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142995718)), newCode), 10000)
-                                Return Text4.Text
+                                Return Text4Edit.Text
                             End If
-                            combinationLength = originalNumber.Length - Text4.Text.Length
-                            newnumber = Convert.ToInt32(originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length))
+                            combinationLength = originalNumber.Length - Text4Edit.Text.Length
+                            newnumber = Convert.ToInt32(originalNumber.Substring(Text4Edit.Text.Length, originalNumber.Length - Text4Edit.Text.Length))
 
                         Else
-                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & Text4.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
+                            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142996085) & Text4Edit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
                             originalNumber = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
                             If originalNumber = String.Empty Then
-                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), Text4.Text), 10000)
-                                Return Text4.Text
+                                GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142996151)), Text4Edit.Text), 10000)
+                                Return Text4Edit.Text
                             End If
-                            Dim newCode As String = originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length)
+                            Dim newCode As String = originalNumber.Substring(Text4Edit.Text.Length, originalNumber.Length - Text4Edit.Text.Length)
                             If Long.TryParse(newCode, newnumber) = False Then
                                 GridHelper.ShowTimedAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142995718)), newCode), 10000)
-                                Return Text4.Text
+                                Return Text4Edit.Text
                             End If
-                            combinationLength = originalNumber.Length - Text4.Text.Length
-                            newnumber = Convert.ToInt32(originalNumber.Substring(Text4.Text.Length, originalNumber.Length - Text4.Text.Length))
+                            combinationLength = originalNumber.Length - Text4Edit.Text.Length
+                            newnumber = Convert.ToInt32(originalNumber.Substring(Text4Edit.Text.Length, originalNumber.Length - Text4Edit.Text.Length))
                         End If
                         ' Padding keeps the suffix width, so "0099" becomes "0100". A result that
                         ' needs more digits simply grows longer.
-                        GenerateNextNumber = Text4.Text & (newnumber + 1).ToString.PadLeft(combinationLength, "0"c)
+                        GenerateNextNumber = Text4Edit.Text & (newnumber + 1).ToString.PadLeft(combinationLength, "0"c)
 
                     Catch ex As Exception
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -222,12 +222,12 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Exit Function
             End If
             ' A Nothing EditValue throws here, and the outer catch returns an empty string.
-            Dim value As String = Text4.EditValue.ToString
+            Dim value As String = Text4Edit.EditValue.ToString
             If value.Length > 0 Then
                 ' A value without the placeholder character is kept as typed after a warning.
                 If value.IndexOf(CallerVerifier.GetString2(-1144076964)) = -1 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144195816)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    GenerateNextNumber = Text4.EditValue
+                    GenerateNextNumber = Text4Edit.EditValue
                     Exit Function
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142995538) & value.ToString.Replace("'", "''") & CallerVerifier.GetString2(-1144195459) & CStr(customerNoMasked.Length) & CallerVerifier.GetString2(-1142995587)
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' When no stored code matches and the value has as many underscores as the mask has
             ' placeholders, the value is returned unchanged.
             If Res.Length = 0 And cNoDelimiterCount = ValueDelimiterCount Then
-                GenerateNextNumber = Text4.EditValue.ToString
+                GenerateNextNumber = Text4Edit.EditValue.ToString
                 Exit Function
             End If
             If Res.Length = 0 Then
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' warned with the digit count and the current value is kept.
             If availableCode = New String("9"c, availableCode.Length) Then
                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144195134)), availableCode.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                GenerateNextNumber = Text4.EditValue
+                GenerateNextNumber = Text4Edit.EditValue
                 Exit Function
             End If
             Dim increasedCodeNo As Integer = AppHelper.ToInt32Safe(availableCode)
@@ -290,21 +290,21 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Function
 
     Private Sub ApplyNextNumber(ByVal sender As Object, ByVal e As EventArgs)
-        Text4.EditValue = GenerateNextNumber()
+        Text4Edit.EditValue = GenerateNextNumber()
         ' A generated number replaces whatever error the field showed.
-        GetValidationProvider().SetError(Text4, String.Empty)
+        ValidationProvider.SetError(Text4Edit, String.Empty)
     End Sub
 
     Private Sub CheckExistingNumber()
         Try
             ' Runs only while the tooltip is empty, that is, after UpdateStatusIcon accepted the
             ' tax number.
-            If GetLogoPicture().ToolTip = String.Empty And GetTaxNumberText().Text.Length > 0 Then
-                Dim recordcount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & GetTaxNumberText().Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247))
+            If LogoPicture.ToolTip = String.Empty And TaxNumberText.Text.Length > 0 Then
+                Dim recordcount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & TaxNumberText.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247))
                 If _isNewRecord = False Then
                     ' For a saved record, the current id is appended to the same query. A count of
                     ' exactly 1 ends the check without a warning.
-                    Dim FocusedCusRecordCount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & GetTaxNumberText().Text.Replace("'", "''") & CallerVerifier.GetString2(-1142995298) & _currentId.ToString() & "")
+                    Dim FocusedCusRecordCount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & TaxNumberText.Text.Replace("'", "''") & CallerVerifier.GetString2(-1142995298) & _currentId.ToString() & "")
                     If FocusedCusRecordCount = 1 Then
                         Exit Sub
                     End If
@@ -312,8 +312,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If recordcount > 0 Then
                     ' No is the default button. Only Yes opens the report for the matching
                     ' records.
-                    If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142995358)), recordcount, GetTaxNumberText().Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                        Dim NewCustomerNumber As String = DataAccess2.ConcatenateColumn(CallerVerifier.GetString2(-1142995007) & GetTaxNumberText().Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247), CallerVerifier.GetString2(-1144066343), False)
+                    If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142995358)), recordcount, TaxNumberText.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                        Dim NewCustomerNumber As String = DataAccess2.ConcatenateColumn(CallerVerifier.GetString2(-1142995007) & TaxNumberText.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247), CallerVerifier.GetString2(-1144066343), False)
                         FormLauncher.OpenReportViewer(Me, String.Empty, CallerVerifier.GetString2(-1142995010), CallerVerifier.GetString2(-1142995053) & NewCustomerNumber & CallerVerifier.GetString2(-1144051193))
                     End If
                 End If
@@ -323,7 +323,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub TrimAndCheckNumber(ByVal sender As Object, ByVal e As EventArgs)
-        GetTaxNumberText().Text = GetTaxNumberText().Text.Trim
+        TaxNumberText.Text = TaxNumberText.Text.Trim
         ' The order matters: the trimmed text must be judged first, because CheckExistingNumber
         ' reads the tooltip that UpdateStatusIcon sets.
         UpdateStatusIcon()
@@ -332,12 +332,12 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub UpdateStatusIcon()
         Try
-            If AppHelper.IsValidTaxNumber(GetTaxNumberText().Text) Then
-                GetLogoPicture().Image = ImageResources.GetBitmap1113()
-                GetLogoPicture().ToolTip = String.Empty
+            If AppHelper.IsValidTaxNumber(TaxNumberText.Text) Then
+                LogoPicture.Image = ImageResources.GetBitmap1113()
+                LogoPicture.ToolTip = String.Empty
             Else
-                GetLogoPicture().Image = ImageResources.GetBitmap0142()
-                GetLogoPicture().ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1144334037))
+                LogoPicture.Image = ImageResources.GetBitmap0142()
+                LogoPicture.ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1144334037))
             End If
         Catch ex As Exception
         End Try
@@ -384,7 +384,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144905934)) Then
                 ' The id is -1 when the focused address row has no convertible value.
-                Dim lngCodeId As Integer = DataAccess2.ToIntOrDefault(GetAddressGridView().GetRowCellValue(GetAddressGridView().FocusedRowHandle, GetAddressGridView().Columns(CallerVerifier.GetString2(-1144181384))), -1)
+                Dim lngCodeId As Integer = DataAccess2.ToIntOrDefault(AddressGridView.GetRowCellValue(AddressGridView.FocusedRowHandle, AddressGridView.Columns(CallerVerifier.GetString2(-1144181384))), -1)
                 Dim editorForm As New GridEditorForm19(CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144905980)), CStr(lngCodeId), True, True, True, Nothing, CategoryLookUp)
                 AddOwnedForm(editorForm)
                 editorForm.Show()
@@ -423,19 +423,19 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub InitializeNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
         Try
             ' Only the first address row gets a default value in this column.
-            If GetAddressGridView().DataRowCount = 0 Then
-                Dim column As GridColumn = GetAddressGridView().Columns(CallerVerifier.GetString2(-1144123753))
-                GetAddressGridView().SetRowCellValue(e.RowHandle, column, TranslationModule.Translate(CallerVerifier.GetString2(-1142981220)))
+            If AddressGridView.DataRowCount = 0 Then
+                Dim column As GridColumn = AddressGridView.Columns(CallerVerifier.GetString2(-1144123753))
+                AddressGridView.SetRowCellValue(e.RowHandle, column, TranslationModule.Translate(CallerVerifier.GetString2(-1142981220)))
             End If
-            GetAddressGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144098548), CallerVerifier.GetString2(-1144099316))
-            GetAddressGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144118496), CallerVerifier.GetString2(-1144101506))
+            AddressGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144098548), CallerVerifier.GetString2(-1144099316))
+            AddressGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144118496), CallerVerifier.GetString2(-1144101506))
             ' Values from the two lookups are copied only when they pass validation. Otherwise the
             ' new row keeps its defaults.
-            If GridHelper.ValidateLookUpEdit(GetComboBox6(), String.Empty, False, False) Then
-                GetAddressGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390225), GetComboBox6().EditValue)
+            If GridHelper.ValidateLookUpEdit(ComboBox6, String.Empty, False, False) Then
+                AddressGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390225), ComboBox6.EditValue)
             End If
-            If GridHelper.ValidateLookUpEdit(GetDeliveryLookUp(), String.Empty, False, False) Then
-                GetAddressGridView().SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390300), GetDeliveryLookUp().EditValue)
+            If GridHelper.ValidateLookUpEdit(DeliveryLookUp, String.Empty, False, False) Then
+                AddressGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144390300), DeliveryLookUp.EditValue)
             End If
         Catch ex As Exception
         End Try
@@ -445,7 +445,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub OpenLookupDialog(ByVal sender As Object, ByVal e As EventArgs)
         Try
             ' The id is -1 when the focused detail row has no convertible value.
-            Dim lngCodeId As Integer = DataAccess2.ToIntOrDefault(GetDetailGridView().GetRowCellValue(GetDetailGridView().FocusedRowHandle, GetDetailGridView().Columns(CallerVerifier.GetString2(-1144484059))), -1)
+            Dim lngCodeId As Integer = DataAccess2.ToIntOrDefault(DetailGridView.GetRowCellValue(DetailGridView.FocusedRowHandle, DetailGridView.Columns(CallerVerifier.GetString2(-1144484059))), -1)
             DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1143647656), CallerVerifier.GetString2(-1143647695), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), Nothing, 350, 600, CStr(lngCodeId), LookUpRepository, 34)
         Catch ex As Exception
         End Try

@@ -40,9 +40,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                             ' The name is upper-cased here and also where it is looked up at 60
                             ' and 103, so a page's category matches its submenu whatever the case
                             ' in the data.
-                            Dim MyKatgorija As New BarSubItem(GetMainBarManager(), dr(0).ToString.ToUpper)
+                            Dim MyKatgorija As New BarSubItem(MainBarManager, dr(0).ToString.ToUpper)
                             MyKatgorija.Name = CallerVerifier.GetString2(-1144194661) & dr(0).ToString.ToUpper
-                            GetMainBarManager().Items.Add(MyKatgorija)
+                            MainBarManager.Items.Add(MyKatgorija)
                             ViewMenu.ItemLinks.Add(MyKatgorija)
                             MyKatgorija.PaintStyle = BarItemPaintStyle.CaptionGlyph
                             MyKatgorija.Glyph = ImageResources.BitmapResource079()
@@ -59,15 +59,15 @@ Partial Public NotInheritable Class EntryEditorForm2
 
                 If dr.HasRows Then
                     Do While dr.Read
-                        Dim MyElement As New BarButtonItem(GetMainBarManager(), CallerVerifier.GetString2(-1144194814) & dr(0))
-                        GetMainBarManager().Items.Add(MyElement)
+                        Dim MyElement As New BarButtonItem(MainBarManager, CallerVerifier.GetString2(-1144194814) & dr(0))
+                        MainBarManager.Items.Add(MyElement)
                         Dim ElementParent As BarSubItem
                         ' An empty column 2 puts the button straight on the view menu instead of
                         ' under a category.
                         If dr(2).ToString.Length = 0 Then
                             ElementParent = ViewMenu
                         Else
-                            ElementParent = CType(GetMainBarManager().Items(CallerVerifier.GetString2(-1144194661) & dr(2).ToString.ToUpper), BarSubItem)
+                            ElementParent = CType(MainBarManager.Items(CallerVerifier.GetString2(-1144194661) & dr(2).ToString.ToUpper), BarSubItem)
                         End If
                         ElementParent.ItemLinks.Add(MyElement)
                         MyElement.PaintStyle = BarItemPaintStyle.CaptionGlyph
@@ -87,9 +87,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If dr2.HasRows Then
                     Do While dr2.Read
                         If (dr2(0).ToString.Trim.Length > 0) Then
-                            Dim MyKatgorija As New BarSubItem(GetMainBarManager(), dr2(0).ToString.ToUpper)
+                            Dim MyKatgorija As New BarSubItem(MainBarManager, dr2(0).ToString.ToUpper)
                             MyKatgorija.Name = CallerVerifier.GetString2(-1144194661) & dr2(0).ToString.ToUpper
-                            GetMainBarManager().Items.Add(MyKatgorija)
+                            MainBarManager.Items.Add(MyKatgorija)
                             ViewMenu.ItemLinks.Add(MyKatgorija)
                             MyKatgorija.PaintStyle = BarItemPaintStyle.CaptionGlyph
                             MyKatgorija.Glyph = ImageResources.BitmapResource079()
@@ -106,13 +106,13 @@ Partial Public NotInheritable Class EntryEditorForm2
 
                 If dr2.HasRows Then
                     Do While dr2.Read
-                        Dim MyElement As New BarButtonItem(GetMainBarManager(), CallerVerifier.GetString2(-1144194814) & dr2(0))
-                        GetMainBarManager().Items.Add(MyElement)
+                        Dim MyElement As New BarButtonItem(MainBarManager, CallerVerifier.GetString2(-1144194814) & dr2(0))
+                        MainBarManager.Items.Add(MyElement)
                         Dim ElementParent As BarSubItem
                         If dr2(2).ToString.Length = 0 Then
                             ElementParent = ViewMenu
                         Else
-                            ElementParent = CType(GetMainBarManager().Items(CallerVerifier.GetString2(-1144194661) & dr2(2).ToString.ToUpper), BarSubItem)
+                            ElementParent = CType(MainBarManager.Items(CallerVerifier.GetString2(-1144194661) & dr2(2).ToString.ToUpper), BarSubItem)
                         End If
                         ElementParent.ItemLinks.Add(MyElement)
                         MyElement.PaintStyle = BarItemPaintStyle.CaptionGlyph
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' If a window with this name is already owned and can be activated, no second copy
                 ' is opened. The same rule holds in the other Open methods.
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144906895)) Then
-                    Dim MyForma As New DataGridForm20(CallerVerifier.GetString2(-1144101327), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142116494)), Text4.Text), CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
+                    Dim MyForma As New DataGridForm20(CallerVerifier.GetString2(-1144101327), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142116494)), Text4Edit.Text), CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub OpenTextForm(ByVal sender As Object, ByVal e As EventArgs)
         ' Opens the text in a non-modal owned window, so editing here does not block this form.
-        Dim MyForm As New SnippetEditorForm(GetTextEdit54().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
+        Dim MyForm As New SnippetEditorForm(TextEdit54.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
         Me.AddOwnedForm(MyForm)
         MyForm.Show()
     End Sub
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ShowInfoDialog(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         If (_currentId > 0) Then
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116124)) & Text4.Text, CallerVerifier.GetString2(-1142116187) & _currentId.ToString & CallerVerifier.GetString2(-1144100262), True, False, False, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116124)) & Text4Edit.Text, CallerVerifier.GetString2(-1142116187) & _currentId.ToString & CallerVerifier.GetString2(-1144100262), True, False, False, False, True)
         End If
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         ' The filter form is shown before its input is filled, so the text goes into the form that
         ' is now displayed.
         AppHost.AppHost.GetFilterForm().Show()
-        ServiceRegistry.GetSlot40().GetInputEdit().Text = GetPhoneEdit5().Text
+        ServiceRegistry.GetSlot40().GetInputEdit().Text = PhoneEdit5.Text
     End Sub
 
     Private Sub OpenDetailWindow(ByVal sender As Object, ByVal e As ItemClickEventArgs)
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If (_currentId > 0) Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144348179)) Then
-                    Dim MyForma As New RecordGridForm29(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348215)) & Text4.Text, CStr(_currentId), True, True, True, Nothing, True, String.Empty, DateTime.MinValue)
+                    Dim MyForma As New RecordGridForm29(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348215)) & Text4Edit.Text, CStr(_currentId), True, True, True, Nothing, True, String.Empty, DateTime.MinValue)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     Private Sub OpenTextFormFromEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New SnippetEditorForm(GetNoteEdit().Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
+        Dim MyForm As New SnippetEditorForm(NoteEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
         Me.AddOwnedForm(MyForm)
         MyForm.Show()
     End Sub
@@ -321,7 +321,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If (_currentId > 0) Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144906612)) Then
-                    Dim MyForma As New RecordListForm6(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142116214)) & Text4.Text, CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
+                    Dim MyForma As New RecordListForm6(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1142116214)) & Text4Edit.Text, CStr(_currentId), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If (_currentId > 0) Then
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144348254)) Then
-                    Dim MyForma As New RecordGridForm45(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348240)) & Text4.Text, CStr(_currentId), True, True, True, Nothing, Nothing, CStr(_currentId), String.Empty, String.Empty)
+                    Dim MyForma As New RecordGridForm45(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144348240)) & Text4Edit.Text, CStr(_currentId), True, True, True, Nothing, Nothing, CStr(_currentId), String.Empty, String.Empty)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -350,37 +350,37 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ShowMessageDialog(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         If (_currentId > 0) Then
-            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116235)) & Text4.Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, True, False, True, False, True)
+            FormLauncher.OpenPrintPreview(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1142116235)) & Text4Edit.Text, CallerVerifier.GetString2(-1142118587) & _currentId.ToString, True, False, True, False, True)
         End If
     End Sub
 
     Private Sub OpenViewerFromFirstEditor(ByVal sender As Object, ByVal e As EventArgs)
         ' Every dialer opens as a modal owned window, which blocks this form until it is closed.
-        Dim MyForm As New DialerForm(GetPhoneEdit1().Text)
+        Dim MyForm As New DialerForm(PhoneEdit1.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
 
     Private Sub OpenViewerFromSecondEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New DialerForm(GetPhoneEdit2().Text)
+        Dim MyForm As New DialerForm(PhoneEdit2.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
 
     Private Sub OpenViewerFromThirdEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New DialerForm(GetPhoneEdit3().Text)
+        Dim MyForm As New DialerForm(PhoneEdit3.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
 
     Private Sub OpenViewerFromFourthEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New DialerForm(GetText04().Text)
+        Dim MyForm As New DialerForm(Text04.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
 
     Private Sub OpenViewerFromFifthEditor(ByVal sender As Object, ByVal e As EventArgs)
-        Dim MyForm As New DialerForm(GetPhoneEdit5().Text)
+        Dim MyForm As New DialerForm(PhoneEdit5.Text)
         Me.AddOwnedForm(MyForm)
         MyForm.ShowDialog()
     End Sub
@@ -393,10 +393,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                     ' An empty start date is filled by LoadDateRange first, because the report
                     ' form receives the date editors themselves rather than copies of their
                     ' values.
-                    If GetDate02().Text.Length = 0 Then
+                    If Date02.Text.Length = 0 Then
                         LoadDateRange(Nothing, Nothing)
                     End If
-                    Dim MyForma As New DateRangeReportForm(CStr(_currentId), GetDate02(), GetDate01())
+                    Dim MyForma As New DateRangeReportForm(CStr(_currentId), Date02, Date01)
                     Me.AddOwnedForm(MyForma)
                     MyForma.Show()
                 End If
@@ -417,10 +417,10 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             ' A DBNull cell is caught here before CStr runs, because CStr would throw on DBNull.
             ' The alert stays for 10000 ms, which is 10 s.
-            If GetContactGridView().GetRowCellValue(GetContactGridView().FocusedRowHandle, GetContactGridView().Columns(CallerVerifier.GetString2(-1144117424))) Is DBNull.Value Then
+            If ContactGridView.GetRowCellValue(ContactGridView.FocusedRowHandle, ContactGridView.Columns(CallerVerifier.GetString2(-1144117424))) Is DBNull.Value Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142116308)), 10000)
             Else
-                Dim MyForm As New DialerForm(CStr(GetContactGridView().GetRowCellValue(GetContactGridView().FocusedRowHandle, GetContactGridView().Columns(CallerVerifier.GetString2(-1144117424)))))
+                Dim MyForm As New DialerForm(CStr(ContactGridView.GetRowCellValue(ContactGridView.FocusedRowHandle, ContactGridView.Columns(CallerVerifier.GetString2(-1144117424)))))
                 Me.AddOwnedForm(MyForm)
                 MyForm.ShowDialog()
             End If
@@ -474,11 +474,11 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If _currentId = 0 Then
                     ' CloseEditor commits any cell that is still being edited, so the rows updated
                     ' on the next line include the latest keystrokes.
-                    GetDetailGridView().CloseEditor()
-                    GetContactGridView().CloseEditor()
+                    DetailGridView.CloseEditor()
+                    ContactGridView.CloseEditor()
                     ' "And" does not short-circuit, so both grids attempt UpdateCurrentRow even
                     ' when the first one fails.
-                    If GetContactGridView().UpdateCurrentRow() And GetDetailGridView().UpdateCurrentRow() Then
+                    If ContactGridView.UpdateCurrentRow() And DetailGridView.UpdateCurrentRow() Then
                         If TrySave(True) Then
                             _isDirty = False
                         End If
@@ -493,11 +493,11 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' if TrySave left it above zero. If it is still zero, the error message below is
             ' shown.
             If _currentId > 0 Then
-                SaveRecord(_currentId, GetText07().Text, GetFieldEdit2().Text, GetFilterComboBox().Text, GetComboBox01().Text, GetFieldEdit5().Text, Text5.Text, GetSearchBox().Text, GetTextBox1().Text, False, True)
+                SaveRecord(_currentId, GetText07().Text, FieldEdit2.Text, GetFilterComboBox().Text, GetComboBox01().Text, FieldEdit5.Text, Text5Edit.Text, GetSearchBox().Text, GetTextBox1().Text, False, True)
                 ' The lookup is refreshed before EditValue is set, so its list is current when the
                 ' value from the database is assigned.
-                GridHelper.RefreshLookUpValue(CategoryLookUp)
-                CategoryLookUp.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+                GridHelper.RefreshLookUpValue(CategoryLookUpEdit)
+                CategoryLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142119363) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
                 ' Reloads the record so the form shows what was stored rather than what was typed.
                 ShowRecord(_currentId)
             Else

@@ -29,14 +29,14 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents ContextMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ContextMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextEdit29 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit54 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ToolbarSubItem2 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents ToolbarButton19 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarSubItem3 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents Label40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit30 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LookUpEdit11 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents TextEdit31 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LinkedLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents NameTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label42 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Button19 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GroupBox5 As DevExpress.XtraEditors.GroupControl
@@ -49,18 +49,18 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' </summary>
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents Label76 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit20 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboBox4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents CheckEdit6 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ToolbarButton57 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton58 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton59 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Label77 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit21 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboBox6 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ToolbarSubItem11 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents ToolbarButton60 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents CheckEdit7 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Label78 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit22 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ComboBox7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Button52 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button53 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ToolbarButton61 As DevExpress.XtraBars.BarButtonItem
