@@ -93,18 +93,18 @@ Partial Public NotInheritable Class EntryEditForm5
             ' set in place and only the category is skipped.
             Try
                 If _mode = 0 Then
-                    BeginDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
-                    BeginTimeEdit.Time = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
-                    ' The interval end goes into EndDateEdit and StartTimeEdit.
-                    EndDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.End
+                    FirstDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
+                    FirstTimeEdit.Time = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
+                    ' The interval end goes into SecondDateEdit and StartTimeEdit.
+                    SecondDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.End
                     StartTimeEdit.Time = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.End
                     CategoryLookup.EditValue = ServiceRegistry.GetSlot76().Scheduler.SelectedResource.Id
                 Else
                     ' Outside mode 0, begin and end both start at the current moment, giving a
                     ' zero-length interval.
-                    BeginDateEdit.DateTime = Now.Date
-                    BeginTimeEdit.Time = Now
-                    EndDateEdit.DateTime = Now.Date
+                    FirstDateEdit.DateTime = Now.Date
+                    FirstTimeEdit.Time = Now
+                    SecondDateEdit.DateTime = Now.Date
                     StartTimeEdit.Time = Now
                 End If
             Catch
@@ -149,11 +149,11 @@ Partial Public NotInheritable Class EntryEditForm5
             End If
 
             If _hasChanges Then
-                ContactLookup.Tag = CallerVerifier.GetString2(-1144213367) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144242247), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144242279)
-                GridHelper.BindSearchLookUpFromDatabase(ContactLookup, CType(ContactLookup.Properties, RepositoryItemGridLookUpEditBase).View, ContactLookup.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), CallerVerifier.GetString2(-1144215015), True, True)
-                CType(ContactLookup.Properties, RepositoryItemGridLookUpEditBase).View.OptionsView.ShowAutoFilterRow = True
+                AssigneeLookup.Tag = CallerVerifier.GetString2(-1144213367) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144242247), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144242279)
+                GridHelper.BindSearchLookUpFromDatabase(AssigneeLookup, CType(AssigneeLookup.Properties, RepositoryItemGridLookUpEditBase).View, AssigneeLookup.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), CallerVerifier.GetString2(-1144215015), True, True)
+                CType(AssigneeLookup.Properties, RepositoryItemGridLookUpEditBase).View.OptionsView.ShowAutoFilterRow = True
             Else
-                ContactLookup.Visible = False
+                AssigneeLookup.Visible = False
                 DetailHost.Visible = False
             End If
 
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class EntryEditForm5
                 If _mode > 0 Then
                     CustomerLookup.EditValue = ServiceRegistry.GetSlot77().CustomerEdit.EditValue
                     StatusLookup.EditValue = ServiceRegistry.GetSlot77().StatusEdit.EditValue
-                    ContactLookup.EditValue = ServiceRegistry.GetSlot77().ContactEdit.EditValue
+                    AssigneeLookup.EditValue = ServiceRegistry.GetSlot77().ContactEdit.EditValue
                     CategoryLookup.EditValue = ServiceRegistry.GetSlot77().CategoryEdit.EditValue
                 End If
             Catch

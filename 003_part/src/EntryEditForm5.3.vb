@@ -147,7 +147,7 @@ Partial Public NotInheritable Class EntryEditForm5
             ' Date text goes through SwapDayMonthFormat before escaping. Each date and time pair
             ' is wrapped in LogFolderName on both sides.
             summary = summary & DataAccess.LogFolderName & EscapeLiteral(AppHelper.SwapDayMonthFormat(ReferenceDateEdit.Text)) & CallerVerifier.GetString2(-1144118488) & EscapeLiteral(ReferenceTimeEdit.Text) & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
-            summary = summary & DataAccess.LogFolderName & EscapeLiteral(AppHelper.SwapDayMonthFormat(EndDateEdit.Text)) & CallerVerifier.GetString2(-1144118488) & EscapeLiteral(EndTimeEdit.Text) & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
+            summary = summary & DataAccess.LogFolderName & EscapeLiteral(AppHelper.SwapDayMonthFormat(SecondDateEdit.Text)) & CallerVerifier.GetString2(-1144118488) & EscapeLiteral(EndTimeEdit.Text) & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
             summary = summary & DataAccess.LogFolderName & EscapeLiteral(AppHelper.SwapDayMonthFormat(StartDateEdit.Text)) & CallerVerifier.GetString2(-1144118488) & EscapeLiteral(StartTimeEdit.Text) & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
             ' ActiveCheck selects between two stored texts, ExportFolderName and FalseText, rather
             ' than writing a Boolean.
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class EntryEditForm5
             summary = summary & SqlClauseBuilder.FormatTextValue(NameTextBox, 50) & CallerVerifier.GetString2(-1144066343)
             summary = summary & SqlClauseBuilder.FormatTextValue(CommentMemo, 0) & CallerVerifier.GetString2(-1144066343)
             summary = summary & SqlClauseBuilder.GetSearchLookUpValue(CustomerLookup) & CallerVerifier.GetString2(-1144066343)
-            summary = summary & SqlClauseBuilder.GetSearchLookUpValue(SupplierLookup) & CallerVerifier.GetString2(-1144066343)
+            summary = summary & SqlClauseBuilder.GetSearchLookUpValue(AssigneeLookup) & CallerVerifier.GetString2(-1144066343)
             summary = summary & DataAccess.GetLookUpEditText(StatusLookup, False) & CallerVerifier.GetString2(-1144066343)
             summary = summary & SqlClauseBuilder.GetSearchLookUpValue(RegionLookup) & CallerVerifier.GetString2(-1144066343)
             summary = summary & SqlClauseBuilder.GetSearchLookUpValue(ProductLookup) & CallerVerifier.GetString2(-1144066343)
@@ -307,15 +307,15 @@ Partial Public NotInheritable Class EntryEditForm5
     End Sub
 
     ''' <summary>
-    ''' Same sequence as for CustomerLookup, applied here to SupplierLookup.
+    ''' Same sequence as for CustomerLookup, applied here to AssigneeLookup.
     ''' </summary>
     Private Sub PopulateCustomerLookUp(sender As Object, e As EventArgs)
         Try
-            DirectCast(SupplierLookup.Properties, RepositoryItemGridLookUpEditBase).PopulateViewColumns()
-            CType(CType(SupplierLookup.Properties, RepositoryItemGridLookUpEditBase).View, ColumnView).Columns(0).Visible = False
-            DirectCast(SupplierLookup.Properties, RepositoryItemLookUpEditBase).BestFitMode = BestFitMode.BestFitResizePopup
-            DirectCast(SupplierLookup.Properties, RepositoryItemGridLookUpEditBase).View.BestFitColumns()
-            SupplierLookup.ShowPopup()
+            DirectCast(AssigneeLookup.Properties, RepositoryItemGridLookUpEditBase).PopulateViewColumns()
+            CType(CType(AssigneeLookup.Properties, RepositoryItemGridLookUpEditBase).View, ColumnView).Columns(0).Visible = False
+            DirectCast(AssigneeLookup.Properties, RepositoryItemLookUpEditBase).BestFitMode = BestFitMode.BestFitResizePopup
+            DirectCast(AssigneeLookup.Properties, RepositoryItemGridLookUpEditBase).View.BestFitColumns()
+            AssigneeLookup.ShowPopup()
         Catch
         End Try
     End Sub
@@ -348,11 +348,11 @@ Partial Public NotInheritable Class EntryEditForm5
     End Sub
 
     ''' <summary>
-    ''' Same pattern, bound to SupplierLookup.
+    ''' Same pattern, bound to AssigneeLookup.
     ''' </summary>
     Private Sub OpenReportForm(sender As Object, e As EventArgs)
         Try
-            Dim pickerForm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, SupplierLookup)
+            Dim pickerForm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, AssigneeLookup)
             Me.AddOwnedForm(pickerForm)
             pickerForm.ShowDialog()
         Catch

@@ -27,10 +27,10 @@ Partial Public NotInheritable Class EntryEditForm5
 
     Private Sub OnSelectClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(Me.seSubProduct, String.Empty, False, False) Then
-                FormLauncher.OpenLookUpEditGrid(Me, CInt(Me.seSubProduct.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Me.seSubProduct, CallerVerifier.GetString2(-1144101327))
+            If GridHelper.ValidateSearchLookUpEdit(Me.ProductLookup, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpEditGrid(Me, CInt(Me.ProductLookup.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Me.ProductLookup, CallerVerifier.GetString2(-1144101327))
             Else
-                FormLauncher.OpenLookUpEdit(Me, Me.seSubProduct)
+                FormLauncher.OpenLookUpEdit(Me, Me.ProductLookup)
             End If
         Catch
 
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class EntryEditForm5
 
     Private Sub OnSetCodeClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(Me.CategoryLookup, String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(Me.CategoryLookup, String.Empty, False, False) Then
                 StatusLookup.EditValue = DataAccess2.ExecuteScalarNullable(CStr(CallerVerifier.GetString2(-1144209511) & Me.CategoryLookup.EditValue))
             Else
                 ' An invalid category is cleared, and the status keeps its previous value.

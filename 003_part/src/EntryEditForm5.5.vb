@@ -139,7 +139,7 @@ Partial Public Class EntryEditForm5
         If LinesGridView.GetRowCellValue(LinesGridView.FocusedRowHandle, LinesGridView.Columns(CallerVerifier.GetString2(-1144212385))) Is DBNull.Value Then
             FormLauncher.OpenRepositoryLookUp(Me, _searchLookUpRepository, Nothing)
         Else
-            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(LinesGridView.GetRowCellValue(LinesGridView.FocusedRowHandle, LinesGridView.Columns(CallerVerifier.GetString2(-1144212385)))), LinesGridControl, String.Empty, Nothing, False, Nothing, LinesGridView, _searchLookUpRepository, Nothing)
+            FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(LinesGridView.GetRowCellValue(LinesGridView.FocusedRowHandle, LinesGridView.Columns(CallerVerifier.GetString2(-1144212385)))), LinesGrid, String.Empty, Nothing, False, Nothing, LinesGridView, _searchLookUpRepository, Nothing)
         End If
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public Class EntryEditForm5
 
     Private Sub OnAutoWidthItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            LinesGridView.OptionsView.ColumnAutoWidth = AutoWidthCheckItem.Checked
+            LinesGridView.OptionsView.ColumnAutoWidth = ProgressCheckItem.Checked
         Catch
         End Try
     End Sub
