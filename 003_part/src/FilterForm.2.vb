@@ -69,10 +69,10 @@ Partial Public NotInheritable Class FilterForm
                 Me.Close()
             End If
 
-            ' The first check closes the form for every record. This one hides RestrictedItem, and
+            ' The first check closes the form for every record. This one hides SixthBarButton, and
             ' closes the form only when a new record is being created.
             If (Not MainMenuHelper.IsFeatureAllowed(238, CallerVerifier.GetString2(-1144247524))) Then
-                RestrictedItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                SixthBarButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                 If (_isNewRecord) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + "238" + " - " + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     _isForceClosed = True
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class FilterForm
         Try
             ' VB converts True to -1 and False to 0, and the integer is cast directly to the enum
             ' value.
-            NewModeItem.Visibility = CType(CInt(Not _isNewRecord), DevExpress.XtraBars.BarItemVisibility)
+            SeventhBarButton.Visibility = CType(CInt(Not _isNewRecord), DevExpress.XtraBars.BarItemVisibility)
             SecondaryBar.Visible = IIf(_isNewRecord, False, True)
 
             ' The grid buttons and counters are hidden only when neither a grid control nor a grid
@@ -247,17 +247,17 @@ Partial Public NotInheritable Class FilterForm
             ' date or key.
             StartDateEdit.EditValue = DBNull.Value
             EndDateEdit.EditValue = DBNull.Value
-            PriceEdit.EditValue = 0.0
+            SecondTextEdit.EditValue = 0.0
 
             NumberEdit.Text = String.Empty
             TitleEdit.Text = String.Empty
             CodeTextEdit.Text = String.Empty
 
             CategoryLookUp.EditValue = DBNull.Value
-            GroupLookUp.EditValue = DBNull.Value
+            TypeLookUp.EditValue = DBNull.Value
             StatusLookUp.EditValue = DBNull.Value
             CategoryLookUp2.EditValue = DBNull.Value
-            ItemSearch.EditValue = DBNull.Value
+            CustomerSearch.EditValue = DBNull.Value
             ProductSearch.EditValue = DBNull.Value
 
             _isDirty = False
@@ -288,15 +288,15 @@ Partial Public NotInheritable Class FilterForm
             CategoryLookUp2.Tag = CallerVerifier.GetString2(-1144844378) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144588469), String.Empty, False) & CallerVerifier.GetString2(-1144844509)
             GridHelper.BindLookUpFromFile(CategoryLookUp2, CStr(CategoryLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), String.Empty, False, 12)
 
-            GroupLookUp.Tag = CallerVerifier.GetString2(-1144844526) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144609794), String.Empty, False) & CallerVerifier.GetString2(-1144844107)
-            GridHelper.BindLookUpFromFile(GroupLookUp, CStr(GroupLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144884032), String.Empty, False, 12)
+            TypeLookUp.Tag = CallerVerifier.GetString2(-1144844526) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144609794), String.Empty, False) & CallerVerifier.GetString2(-1144844107)
+            GridHelper.BindLookUpFromFile(TypeLookUp, CStr(TypeLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144884032), String.Empty, False, 12)
 
             StatusLookUp.Tag = CallerVerifier.GetString2(-1144844190) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144609874), String.Empty, False) & CallerVerifier.GetString2(-1144844257)
             GridHelper.BindLookUpFromFile(StatusLookUp, CStr(StatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144845197), String.Empty, False, 12)
 
-            ItemSearch.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(ItemSearch, ItemSearch.Properties.View, CStr(ItemSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1144215015), True, True)
-            ItemSearch.Properties.View.OptionsView.ShowAutoFilterRow = True
+            CustomerSearch.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(CustomerSearch, CustomerSearch.Properties.View, CStr(CustomerSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1144215015), True, True)
+            CustomerSearch.Properties.View.OptionsView.ShowAutoFilterRow = True
 
             ProductSearch.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
             GridHelper.BindSearchLookUpFromDatabase(ProductSearch, ProductSearch.Properties.View, CStr(ProductSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1144215015), True, True)
@@ -362,7 +362,7 @@ Partial Public NotInheritable Class FilterForm
                 _isDirty = False
                 If (ServiceRegistry.GetSlot111() IsNot Nothing) Then
 
-                    ServiceRegistry.GetSlot111().ReloadList(Nothing, Nothing)
+                    ServiceRegistry.GetSlot111().RefreshData(Nothing, Nothing)
 
                     If (_gridView IsNot Nothing) Then
                         UpdateCounts()

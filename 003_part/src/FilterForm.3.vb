@@ -111,7 +111,7 @@ Partial Public NotInheritable Class FilterForm
                 Return False
             End If
 
-            If GridHelper.ValidateSearchLookUpEdit(leSaleId_GE, String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(CustomerSearch, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144843538)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return False
             End If
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class FilterForm
     End Sub
 
     Private Sub PickSecondaryLookup(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1144843591), CallerVerifier.GetString2(-1144609794), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144843591), SaleLookUp, 350, 600, IIf(IsDBNull(SaleLookUp.EditValue) = True, 0, SaleLookUp.EditValue), Nothing, 238)
+        DataAccess2.OpenLookUpChildForm(Me, CallerVerifier.GetString2(-1144843591), CallerVerifier.GetString2(-1144609794), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144843591), TypeLookUp, 350, 600, IIf(IsDBNull(TypeLookUp.EditValue) = True, 0, TypeLookUp.EditValue), Nothing, 238)
     End Sub
 
     Private Sub PickTertiaryLookup(sender As Object, e As EventArgs)
@@ -283,7 +283,7 @@ Partial Public NotInheritable Class FilterForm
 
     Private Sub OpenLookupEditorForm(sender As Object, e As EventArgs)
         Try
-            Dim mustresdetaylimakine As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, leSaleId_GE)
+            Dim mustresdetaylimakine As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CustomerSearch)
             ' Owning the dialog keeps it tied to this form. Errors while opening it are ignored.
             AddOwnedForm(mustresdetaylimakine)
             mustresdetaylimakine.ShowDialog()
@@ -304,10 +304,10 @@ Partial Public NotInheritable Class FilterForm
         Try
             ' With a valid selection, the grid opens for that id. Otherwise the search opens so
             ' the user can pick one. CInt is only reached after validation.
-            If GridHelper.ValidateSearchLookUpEdit(leSaleId_GE, String.Empty, False, False) = True Then
-                FormLauncher.OpenLookUpSearchGrid(Me, CInt(leSaleId_GE.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, leSaleId_GE, CallerVerifier.GetString2(-1144101327), Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(CustomerSearch, String.Empty, False, False) = True Then
+                FormLauncher.OpenLookUpSearchGrid(Me, CInt(CustomerSearch.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, CustomerSearch, CallerVerifier.GetString2(-1144101327), Nothing)
             Else
-                FormLauncher.OpenLookUpSearch(Me, leSaleId_GE, True, Nothing, 3)
+                FormLauncher.OpenLookUpSearch(Me, CustomerSearch, True, Nothing, 3)
             End If
         Catch
         End Try
@@ -531,9 +531,9 @@ Partial Public NotInheritable Class FilterForm
     ''' </summary>
     Private Sub ConfigureLookupColumns(sender As Object, e As System.ComponentModel.CancelEventArgs)
         Try
-            leSaleId_GE.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-            leSaleId_GE.Properties.BestFitMode = BestFitMode.BestFitResizePopup
-            leSaleId_GE.Properties.View.BestFitColumns()
+            CustomerSearch.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+            CustomerSearch.Properties.BestFitMode = BestFitMode.BestFitResizePopup
+            CustomerSearch.Properties.View.BestFitColumns()
         Catch
         End Try
     End Sub

@@ -90,6 +90,7 @@ Partial NotInheritable Class FilterForm
         Me.SecondLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FirstLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NumberEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FilterGroup = New DevExpress.XtraEditors.GroupControl()
         Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.RowContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
@@ -449,6 +450,7 @@ Partial NotInheritable Class FilterForm
         Me.MainTabPage.Controls.Add(Me.SecondLabel)
         Me.MainTabPage.Controls.Add(Me.FirstLabel)
         Me.MainTabPage.Controls.Add(Me.NumberEdit)
+        Me.MainTabPage.Controls.Add(Me.SecondTextEdit)
         Me.MainTabPage.Controls.Add(Me.FilterGroup)
         Me.MainTabPage.Controls.Add(Me.FilterTextEdit)
         Me.MainTabPage.Name = "MainTabPage"

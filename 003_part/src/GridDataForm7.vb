@@ -13,6 +13,13 @@ Partial Public NotInheritable Class GridDataForm7
     Dim _targetQuery As String
     Dim _mainView As DevExpress.XtraGrid.Views.Base.BaseView
     Dim _mainColumn As DevExpress.XtraGrid.Columns.GridColumn
+    ' No piece holds these: the right checked on load is the one FilterForm and GridEditorForm7
+    ' check for the same feature 238, and the key column is the key the program's grids use. The
+    ' memo column and the delete statement around the key are not in the first commit, so the
+    ' memo editor is not attached and the delete job cannot run.
+    Dim PermissionKey As String = CallerVerifier.GetString2(-1144247508)
+    Dim KeyColumnName As String = CallerVerifier.GetString2(-1144101327)
+    Dim YJ_Prettyname, DeleteQueryStart, DeleteQueryEnd As String
 
     ''' <summary>
     ''' Attached to the YJ_Prettyname column in Load. With RowAutoHeight on, long text grows the
