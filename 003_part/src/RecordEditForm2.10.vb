@@ -14,23 +14,23 @@ Partial Public NotInheritable Class RecordEditForm2
 #Region "AKTIVNOST - KOD U VEZI SA SVIM ELEMENTIMA ZA EDITOVANJE"
     Private Function ValidateInput() As Boolean
         Try
-            If IsDate(GetDateEditor().EditValue) = False Then
+            If IsDate(DateEditor.EditValue) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251103)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
 
-            If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142067727)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
 
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(SecondLookUp, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142688525)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
 
             'provera partnera
-            If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144833296)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -43,37 +43,37 @@ Partial Public NotInheritable Class RecordEditForm2
 
             'provera obracuna
             If IsLocked = False Then
-                If GetSecondTextBox2().Text.Length = 0 Or GetSecondTextBox2().Text = CallerVerifier.GetString2(-1144099316) Then
+                If SecondTextBox2.Text.Length = 0 Or SecondTextBox2.Text = CallerVerifier.GetString2(-1144099316) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144833391)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
             End If
 
             'da li je iznos IN prazan
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp2(), String.Empty, False, False) = False And Convert.ToDecimal(GetEighthTextEdit().Text) <> 0 Then
+            If GridHelper.ValidateLookUpEdit(SecondLookUp2, String.Empty, False, False) = False And Convert.ToDecimal(EighthTextEdit.Text) <> 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142688624)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
-                GetSecondLookUp2().ShowPopup()
+                SecondLookUp2.ShowPopup()
                 Return False
             End If
 
-            If GridHelper.ValidateLookUpEdit(GetLookUpEditor(), String.Empty, False, False) = False And Convert.ToDecimal(GetNinthTextEdit().Text) <> 0 Then
+            If GridHelper.ValidateLookUpEdit(LookUpEditor, String.Empty, False, False) = False And Convert.ToDecimal(NinthTextEdit.Text) <> 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142688624)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
-                GetLookUpEditor().ShowPopup()
+                LookUpEditor.ShowPopup()
                 Return False
             End If
 
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp2(), String.Empty, False, False) = False And GridHelper.ValidateLookUpEdit(GetLookUpEditor(), String.Empty, False, False) = True Then
+            If GridHelper.ValidateLookUpEdit(SecondLookUp2, String.Empty, False, False) = False And GridHelper.ValidateLookUpEdit(LookUpEditor, String.Empty, False, False) = True Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142688261)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
 
-            If GetSecondaryGridView().DataRowCount = 0 Then
+            If _gridView2.DataRowCount = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142759957)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
 
             If _isLocked = True And Multiplier <> 0 Then
-                If comu(True) = False Then
+                If CheckLinkedDocuments(True) = False Then
                     Return False
                 End If
             End If
@@ -85,14 +85,14 @@ Partial Public NotInheritable Class RecordEditForm2
                 End If
             End If
 
-            If GetSecondTextBox2().Text.Length > 0 Then
+            If SecondTextBox2.Text.Length > 0 Then
                 If DataAccess.IsDirty = True Then
-                    If Convert.ToDecimal(GetSecondTextBox2().Text) > Long.MaxValue Then
+                    If Convert.ToDecimal(SecondTextBox2.Text) > Long.MaxValue Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142759727)) + CallerVerifier.GetString2(-1142688437), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Return False
                     End If
                 Else
-                    If Convert.ToDecimal(GetSecondTextBox2().Text) > Integer.MaxValue Then
+                    If Convert.ToDecimal(SecondTextBox2.Text) > Integer.MaxValue Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142759727)) + CallerVerifier.GetString2(-1142688425), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Return False
                     End If
@@ -101,11 +101,11 @@ Partial Public NotInheritable Class RecordEditForm2
 
             Try
                 Dim ukupno_ulaz As Decimal = 0
-                If GridHelper.ValidateLookUpEdit(GetSecondLookUp2(), String.Empty, False, False) = True Then ukupno_ulaz = ukupno_ulaz + Convert.ToDecimal(GetEighthTextEdit().Text)
-                If GridHelper.ValidateLookUpEdit(GetLookUpEditor(), String.Empty, False, False) = True Then ukupno_ulaz = ukupno_ulaz + Convert.ToDecimal(GetNinthTextEdit().Text)
+                If GridHelper.ValidateLookUpEdit(SecondLookUp2, String.Empty, False, False) = True Then ukupno_ulaz = ukupno_ulaz + Convert.ToDecimal(EighthTextEdit.Text)
+                If GridHelper.ValidateLookUpEdit(LookUpEditor, String.Empty, False, False) = True Then ukupno_ulaz = ukupno_ulaz + Convert.ToDecimal(NinthTextEdit.Text)
 
-                If Math.Round(Math.Abs(GetFourthTextBox().EditValue), 2) <> Math.Round(Math.Abs(ukupno_ulaz), 2) And Math.Abs(ukupno_ulaz) > 0 Then
-                    If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142688455)), GetFourthTextBox().Text, ukupno_ulaz) + CallerVerifier.GetString2(-1144108132) + TranslationModule.Translate(CallerVerifier.GetString2(-1142688112)), TranslationModule.Translate(CallerVerifier.GetString2(-1142759653)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                If Math.Round(Math.Abs(FourthTextBox.EditValue), 2) <> Math.Round(Math.Abs(ukupno_ulaz), 2) And Math.Abs(ukupno_ulaz) > 0 Then
+                    If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142688455)), FourthTextBox.Text, ukupno_ulaz) + CallerVerifier.GetString2(-1144108132) + TranslationModule.Translate(CallerVerifier.GetString2(-1142688112)), TranslationModule.Translate(CallerVerifier.GetString2(-1142759653)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                     Else
                         Return False
                     End If
@@ -137,22 +137,22 @@ Partial Public NotInheritable Class RecordEditForm2
 
             'provera procenta u vezi kreiranja fakture
             If _isLocked = False Then
-                If GetFirstTextEdit().Text.Length > 0 And GetFirstTextEdit().Text <> CallerVerifier.GetString2(-1144099316) Then
+                If FirstTextEdit.Text.Length > 0 And FirstTextEdit.Text <> CallerVerifier.GetString2(-1144099316) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142775341)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
-                If GetSecondTextEdit().Text.Length > 0 And GetSecondTextEdit().Text <> CallerVerifier.GetString2(-1144099316) Then
+                If SecondTextEdit.Text.Length > 0 And SecondTextEdit.Text <> CallerVerifier.GetString2(-1144099316) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142775070)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
             End If
 
             If IsReadOnly = True And IsLocked = False Then
-                If GetSeventhTextBox().EditValue = String.Empty Then
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & GetFirstLookUp().EditValue & CallerVerifier.GetString2(-1142687862) & GetSecondTextBox2().EditValue & CallerVerifier.GetString2(-1144253922)
+                If SeventhTextBox.EditValue = String.Empty Then
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & FirstLookUp.EditValue & CallerVerifier.GetString2(-1142687862) & SecondTextBox2.EditValue & CallerVerifier.GetString2(-1144253922)
 
                 Else
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & GetFirstLookUp().EditValue & CallerVerifier.GetString2(-1142687897) & Replace(CStr(GetSeventhTextBox().EditValue), "'", "''") & CallerVerifier.GetString2(-1142687905) & GetSecondTextBox2().EditValue & CallerVerifier.GetString2(-1144253922)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & FirstLookUp.EditValue & CallerVerifier.GetString2(-1142687897) & Replace(CStr(SeventhTextBox.EditValue), "'", "''") & CallerVerifier.GetString2(-1142687905) & SecondTextBox2.EditValue & CallerVerifier.GetString2(-1144253922)
                 End If
 
                 Dim racun As Integer
@@ -175,8 +175,8 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Function CountZeroValueRows() As Integer
         Try
             Dim ix As Integer = 0
-            For i As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
-                If AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078))), 8) = 0 Then
+            For i As Integer = 0 To _gridView2.DataRowCount - 1
+                If AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144113078))), 8) = 0 Then
                     ix = ix + 1
                 End If
             Next
@@ -188,20 +188,20 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Function CountNegativeStockRows() As Integer
         Try
             Dim ix As Integer = 0
-            For i As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
-                If AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) = False Then
-                    Dim iU As Integer = GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))
+            For i As Integer = 0 To _gridView2.DataRowCount - 1
+                If AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) = False Then
+                    Dim iU As Integer = _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))
                     Dim [iS] As Decimal
                     If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) = True Then
                         [iS] = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) + iU.ToString + CallerVerifier.GetString2(-1142773413) & primaryLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                     Else
                         [iS] = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) + iU.ToString + CallerVerifier.GetString2(-1144100262))
                     End If
-                    Dim iKum As Decimal = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548))), 8)
+                    Dim iKum As Decimal = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144126548))), 8)
                     _previousQuantity = 0
                     If _isLocked = False Then
-                        If AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327)))) = False Then
-                            _previousQuantity = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142687993) & GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327))).ToString & CallerVerifier.GetString2(-1144100262))
+                        If AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144101327)))) = False Then
+                            _previousQuantity = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142687993) & _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144101327))).ToString & CallerVerifier.GetString2(-1144100262))
                         End If
                     End If
                     If [iS] + ((iKum - _previousQuantity) * Multiplier) < 0 Then
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub NewRecordClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            If comd() = True Then
+            If HasUnsavedChanges() = True Then
                 Dim k As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If k = vbYes Then
                     OnSaveClicked(Nothing, Nothing)
@@ -228,7 +228,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 ApplyActiveFilter()
                 ConfigureSourceEdit(False)
                 _recordId = 0
-                GetFirstTextBox().Text = String.Empty
+                FirstTextBox.Text = String.Empty
                 LoadRecord(Nothing, Nothing)
             End If
         Catch
@@ -250,58 +250,58 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim iRcis As Boolean = False
             Dim i As Integer
             Dim i2 As Integer
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687521) + GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687521) + FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
 
             If DataAccess.IsDirty = True Then
                 Dim r As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                 If r.HasRows = True Then
-                    GridHelper.SetColumnsVisibility(GetSecondaryGridView(), False, False, False)
+                    GridHelper.SetColumnsVisibility(_gridView2, False, False, False)
                     r.Read()
                     iRcis = r.Item(CallerVerifier.GetString2(-1144229648))
                     Dim ib As Short = -1
                     For i = 0 To r.FieldCount - 1
                         If r.Item(i) Then
                             ib = ib + 1
-                            GetSecondaryGridView().Columns(r.GetName(i)).VisibleIndex = ib
+                            _gridView2.Columns(r.GetName(i)).VisibleIndex = ib
                         End If
                     Next
                 End If
 
                 If r.Item(CallerVerifier.GetString2(-1144309511)) Then
-                    GetFirstCheckBox().CheckState = CheckState.Checked
+                    FirstCheckBox.CheckState = CheckState.Checked
                 Else
-                    GetFirstCheckBox().CheckState = CheckState.Unchecked
+                    FirstCheckBox.CheckState = CheckState.Unchecked
                 End If
                 r.Close()
             Else
                 Dim r As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If r.HasRows = True Then
-                    GridHelper.SetColumnsVisibility(GetSecondaryGridView(), False, False, False)
+                    GridHelper.SetColumnsVisibility(_gridView2, False, False, False)
                     r.Read()
                     iRcis = r.Item(CallerVerifier.GetString2(-1144229648))
                     Dim ib As Short = -1
                     For i2 = 0 To r.FieldCount - 1
                         If r.Item(i2) Then
                             ib = ib + 1
-                            GetSecondaryGridView().Columns(r.GetName(i2)).VisibleIndex = ib
+                            _gridView2.Columns(r.GetName(i2)).VisibleIndex = ib
                         End If
                     Next
                 End If
 
                 If r.Item(CallerVerifier.GetString2(-1144309511)) Then
-                    GetFirstCheckBox().CheckState = CheckState.Checked
+                    FirstCheckBox.CheckState = CheckState.Checked
                 Else
-                    GetFirstCheckBox().CheckState = CheckState.Unchecked
+                    FirstCheckBox.CheckState = CheckState.Unchecked
                 End If
                 r.Close()
             End If
 
             If iRcis = True Then
-                GridHelper.SetColumnLayout(GetSecondaryGridView(), CallerVerifier.GetString2(-1143014818), 50, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).VisibleIndex + 1)
+                GridHelper.SetColumnLayout(_gridView2, CallerVerifier.GetString2(-1143014818), 50, _gridView2.Columns(CallerVerifier.GetString2(-1144229648)).VisibleIndex + 1)
             End If
 
-            GridHelper.SetColumnLayout(GetSecondaryGridView(), CallerVerifier.GetString2(-1143016827), 0, 0)
-            GridHelper.SetColumnLayout(GetSecondaryGridView(), CallerVerifier.GetString2(-1144397672), 0, 0)
+            GridHelper.SetColumnLayout(_gridView2, CallerVerifier.GetString2(-1143016827), 0, 0)
+            GridHelper.SetColumnLayout(_gridView2, CallerVerifier.GetString2(-1144397672), 0, 0)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142687292) + ex.Message.ToString, 10000)
         End Try

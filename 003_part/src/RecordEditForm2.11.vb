@@ -26,12 +26,12 @@ Partial Public NotInheritable Class RecordEditForm2
                     entryText23.EditValue = sdc.Item(CallerVerifier.GetString2(-1143362410))
                     entryText17.EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1144227034)), 4)
                     entryText22.EditValue = sdc.Item(CallerVerifier.GetString2(-1143362340))
-                    GetRateEdit1().EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362857)), 4)
+                    RateEdit1.EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362857)), 4)
                     entryText21.EditValue = sdc.Item(CallerVerifier.GetString2(-1143362323))
-                    GetRateEdit2().EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362874)), 4)
+                    RateEdit2.EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362874)), 4)
                     entryText20.EditValue = sdc.Item(CallerVerifier.GetString2(-1143362754))
                     entryText14.EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362827)), 4)
-                    GetCodeEdit().EditValue = sdc.Item(CallerVerifier.GetString2(-1143362737))
+                    CodeEdit.EditValue = sdc.Item(CallerVerifier.GetString2(-1143362737))
                     entryText13.EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362844)), 4)
                     entryText18.EditValue = sdc.Item(CallerVerifier.GetString2(-1143362664))
                     entryText12.EditValue = AppHelper.ParseRoundedDecimal(sdc.Item(CallerVerifier.GetString2(-1143362837)), 4)
@@ -40,8 +40,8 @@ Partial Public NotInheritable Class RecordEditForm2
                     entryText10.EditValue = sdc.Item(CallerVerifier.GetString2(-1144204314))
                     entryText6.EditValue = sdc.Item(CallerVerifier.GetString2(-1144204718))
                     entryText9.EditValue = sdc.Item(CallerVerifier.GetString2(-1144204782))
-                    GetInfoEdit1().EditValue = sdc.Item(CallerVerifier.GetString2(-1144204735))
-                    GetInfoEdit2().EditValue = sdc.Item(CallerVerifier.GetString2(-1144204786))
+                    InfoEdit1.EditValue = sdc.Item(CallerVerifier.GetString2(-1144204735))
+                    InfoEdit2.EditValue = sdc.Item(CallerVerifier.GetString2(-1144204786))
                     entryText4.EditValue = sdc.Item(CallerVerifier.GetString2(-1144204688))
                     entryText3.EditValue = sdc.Item(CallerVerifier.GetString2(-1143363004))
                     notesMemo.EditValue = sdc.Item(CallerVerifier.GetString2(-1143363291))
@@ -56,12 +56,12 @@ Partial Public NotInheritable Class RecordEditForm2
                     entryText23.EditValue = odc.Item(CallerVerifier.GetString2(-1143362410))
                     entryText17.EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1144227034)), 4)
                     entryText22.EditValue = odc.Item(CallerVerifier.GetString2(-1143362340))
-                    GetRateEdit1().EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362857)), 4)
+                    RateEdit1.EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362857)), 4)
                     entryText21.EditValue = odc.Item(CallerVerifier.GetString2(-1143362323))
-                    GetRateEdit2().EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362874)), 4)
+                    RateEdit2.EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362874)), 4)
                     entryText20.EditValue = odc.Item(CallerVerifier.GetString2(-1143362754))
                     entryText14.EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362827)), 4)
-                    GetCodeEdit().EditValue = odc.Item(CallerVerifier.GetString2(-1143362737))
+                    CodeEdit.EditValue = odc.Item(CallerVerifier.GetString2(-1143362737))
                     entryText13.EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362844)), 4)
                     entryText18.EditValue = odc.Item(CallerVerifier.GetString2(-1143362664))
                     entryText12.EditValue = AppHelper.ParseRoundedDecimal(odc.Item(CallerVerifier.GetString2(-1143362837)), 4)
@@ -70,8 +70,8 @@ Partial Public NotInheritable Class RecordEditForm2
                     entryText10.EditValue = odc.Item(CallerVerifier.GetString2(-1144204314))
                     entryText6.EditValue = odc.Item(CallerVerifier.GetString2(-1144204718))
                     entryText9.EditValue = odc.Item(CallerVerifier.GetString2(-1144204782))
-                    GetInfoEdit1().EditValue = odc.Item(CallerVerifier.GetString2(-1144204735))
-                    GetInfoEdit2().EditValue = odc.Item(CallerVerifier.GetString2(-1144204786))
+                    InfoEdit1.EditValue = odc.Item(CallerVerifier.GetString2(-1144204735))
+                    InfoEdit2.EditValue = odc.Item(CallerVerifier.GetString2(-1144204786))
                     entryText4.EditValue = odc.Item(CallerVerifier.GetString2(-1144204688))
                     entryText3.EditValue = odc.Item(CallerVerifier.GetString2(-1143363004))
                     notesMemo.EditValue = odc.Item(CallerVerifier.GetString2(-1143363291))
@@ -89,12 +89,12 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' </summary>
     Private Sub RefreshForm()
         Try
-            GetSeventhTextBox().EditValue = String.Empty '----------------------Sanıyorm Dökümantasyon Referans Numarası Sıfırla
-            GetSecondTextBox2().EditValue = String.Empty '----------------------Grup Seçim Kodunun Açıklamasını Sıfırla
+            SeventhTextBox.EditValue = String.Empty '----------------------Sanıyorm Dökümantasyon Referans Numarası Sıfırla
+            SecondTextBox2.EditValue = String.Empty '----------------------Grup Seçim Kodunun Açıklamasını Sıfırla
             IsFlagged = False
             IsAltFlagged = False
-            If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) Then
-                LoadQuery = CallerVerifier.GetString2(-1142686998) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142687129), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142687157) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142687150), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142687198) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144832896) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142687179), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142687204) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142686721), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142686756) & GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+            If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) Then
+                LoadQuery = CallerVerifier.GetString2(-1142686998) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142687129), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142687157) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142687150), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142687198) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144832896) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142687179), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142687204) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142686721), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142686756) & FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 Dim groupType As String
                 Dim repeatCode As Integer
                 If DataAccess.IsDirty Then '-----------------------------------------------------Veri Tabanındaki kayıtları datareader a al, tek tek field deki değere göre ilgili controllerin editvaluelarına ata
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     odc = Nothing
                 End If
 
-                GetLookUpSelector().EditValue = DataAccess2.ExecuteScalarNullable(CallerVerifier.GetString2(-1142686965) & GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262))
+                LookUpSelector.EditValue = DataAccess2.ExecuteScalarNullable(CallerVerifier.GetString2(-1142686965) & FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262))
                 '--------------------------DÖKÜMANTASYON İLE İLİŞİLİ GENEL AYARLARI YAPTIR------------------------------------------------------
                 If ActiveState = 0 Then SetEditorsEnabled(False) Else SetEditorsEnabled(True)
 
@@ -157,38 +157,38 @@ Partial Public NotInheritable Class RecordEditForm2
                 '-----------------------------------------KISMİ FATURALANDIRILIP FATURALANDIRILMADIĞINA GÖRE HESAPLAMALARI TEKRAR TEKRAR HESAPLA BELKİ DE FATURALANDIRILMIŞ SATIRLARIN SAYI VEYA FİYATLARINDA DEĞİŞİKLİK VARDIR!
                 Dim previousPartial As Boolean = Bradezo
                 If previousPartial <> Bradezo Then RecalculateTotals()
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144746504)).OptionsColumn.AllowEdit = Bradezo
-                GetNinthButton().Enabled = CanSave '--------------------BUTON YENİ KAYIT EKLE GÖRÜNSÜN MÜ TRUE-FALSE ÇALIŞSIN MI?
+                _gridView2.Columns(CallerVerifier.GetString2(-1144746504)).OptionsColumn.AllowEdit = Bradezo
+                NinthButton.Enabled = CanSave '--------------------BUTON YENİ KAYIT EKLE GÖRÜNSÜN MÜ TRUE-FALSE ÇALIŞSIN MI?
                 If IsReadOnly And Not IsLocked Then
                     GenerateNextCode(False)
                 ElseIf IsLocked Then
-                    GetSeventhTextBox().Enabled = False
-                    GetSecondTextBox2().Enabled = False
+                    SeventhTextBox.Enabled = False
+                    SecondTextBox2.Enabled = False
                 Else
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142686514) & GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142686514) & FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                     MatchCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
-                    If MatchCount = 0 Then MatchCount = GetFirstLookUp().EditValue
-                    GetSeventhTextBox().Enabled = True
-                    GetSecondTextBox2().Enabled = True
+                    If MatchCount = 0 Then MatchCount = FirstLookUp.EditValue
+                    SeventhTextBox.Enabled = True
+                    SecondTextBox2.Enabled = True
                 End If
                 If Not IsLoading Then
-                    If repeatCode > 0 Then GetSearchLookUp().EditValue = repeatCode Else GetSearchLookUp().EditValue = DBNull.Value
+                    If repeatCode > 0 Then SearchLookUp.EditValue = repeatCode Else SearchLookUp.EditValue = DBNull.Value
                 End If
 
-                LoadGroupDefaults()
-                GetFirstLookUp().SuperTip = GridHelper.BuildSuperToolTip(CallerVerifier.GetString2(-1144218070), groupType, String.Empty, False)
-                LoadRecordValues(GetFirstLookUp().EditValue) '------------------------Kaydı Ayrıntılı Alanlara Aktar
+                LoadColumnSettings()
+                FirstLookUp.SuperTip = GridHelper.BuildSuperToolTip(CallerVerifier.GetString2(-1144218070), groupType, String.Empty, False)
+                LoadRecordValues(FirstLookUp.EditValue) '------------------------Kaydı Ayrıntılı Alanlara Aktar
             Else
                 CategoryLabel = String.Empty
                 AmountMode = 0
                 StatusCode = 0
                 Multiplier = 0
-                GetNinthButton().Enabled = False
+                NinthButton.Enabled = False
                 MinLevel = 0
                 MaxLevel = 0
-                GetLookUpSelector().EditValue = DBNull.Value
-                GetSearchLookUp().EditValue = DBNull.Value
-                GetFirstLookUp().SuperTip = Nothing
+                LookUpSelector.EditValue = DBNull.Value
+                SearchLookUp.EditValue = DBNull.Value
+                FirstLookUp.SuperTip = Nothing
                 ResetEditors()
             End If
         Catch ex As Exception
@@ -200,10 +200,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub ApplyPendingNumber()
         Try
-            If Not GetFifthButton().Enabled Then Exit Sub
+            If Not FifthButton.Enabled Then Exit Sub
             If Not IsLoading Then
-                If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                    If PendingNumber > 0 And GetSecondLookUp2().Enabled Then GetSecondLookUp2().EditValue = PendingNumber Else GetSecondLookUp2().EditValue = DBNull.Value
+                If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) Then
+                    If PendingNumber > 0 And SecondLookUp2.Enabled Then SecondLookUp2.EditValue = PendingNumber Else SecondLookUp2.EditValue = DBNull.Value
                 End If
             End If
 
@@ -213,8 +213,8 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub UpdateColumnCaptions()
         Try
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetSerialCaption() '------------Seri No
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).Caption = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).Caption & CallerVerifier.GetString2(-1143014734)
+            _gridView2.Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetAmountModeKey() '------------Seri No
+            _gridView2.Columns(CallerVerifier.GetString2(-1144212110)).Caption = _gridView2.Columns(CallerVerifier.GetString2(-1144212035)).Caption & CallerVerifier.GetString2(-1143014734)
         Catch
         End Try
     End Sub
@@ -225,25 +225,25 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub GenerateNextCode(advanceOne As Boolean)
         Try
             If IsLoading Then Exit Sub
-            If OriginalId = GetFirstLookUp().EditValue Then
-                GetSeventhTextBox().EditValue = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142686592) & _recordId.ToString & CallerVerifier.GetString2(-1144100262))
-                GetSecondTextBox2().EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142686634) & _recordId.ToString & CallerVerifier.GetString2(-1144100262))
+            If OriginalId = FirstLookUp.EditValue Then
+                SeventhTextBox.EditValue = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142686592) & _recordId.ToString & CallerVerifier.GetString2(-1144100262))
+                SecondTextBox2.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142686634) & _recordId.ToString & CallerVerifier.GetString2(-1144100262))
             Else
-                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142686514) & GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142686514) & FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 MatchCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                 Dim matchedCount As Integer
                 Dim nextNumber As Long
                 Dim expectedCode As String = String.Empty
                 If MatchCount = 0 Then
-                    MatchCount = GetFirstLookUp().EditValue
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262) '----------SON DÖKÜMAN NUMARASINI ÇEK
-                    GetSeventhTextBox().EditValue = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
+                    MatchCount = FirstLookUp.EditValue
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262) '----------SON DÖKÜMAN NUMARASINI ÇEK
+                    SeventhTextBox.EditValue = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & MatchCount.ToString & CallerVerifier.GetString2(-1144100262)
                     expectedCode = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & GetFirstLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144100262) '----------SON DÖKÜMAN NUMARASINI ÇEK
-                    GetSeventhTextBox().EditValue = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
-                    If GetSeventhTextBox().EditValue <> expectedCode Then
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & FirstLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262) '----------SON DÖKÜMAN NUMARASINI ÇEK
+                    SeventhTextBox.EditValue = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
+                    If SeventhTextBox.EditValue <> expectedCode Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144742140)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If
@@ -252,10 +252,10 @@ Partial Public NotInheritable Class RecordEditForm2
                 nextNumber = DataAccess2.ExecuteScalarLong(DataAccess.ControlTypeName) + IIf(advanceOne, 1, 0)
                 Do
                     nextNumber += 1
-                    If GetSeventhTextBox().EditValue = String.Empty Then
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & GetFirstLookUp().EditValue & CallerVerifier.GetString2(-1142687862) & nextNumber.ToString & CallerVerifier.GetString2(-1144253922)
+                    If SeventhTextBox.EditValue = String.Empty Then
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & FirstLookUp.EditValue & CallerVerifier.GetString2(-1142687862) & nextNumber.ToString & CallerVerifier.GetString2(-1144253922)
                     Else
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & GetFirstLookUp().EditValue & CallerVerifier.GetString2(-1142687897) & GetSeventhTextBox().EditValue & CallerVerifier.GetString2(-1142687905) & nextNumber.ToString & CallerVerifier.GetString2(-1144253922)
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142687747) & FirstLookUp.EditValue & CallerVerifier.GetString2(-1142687897) & SeventhTextBox.EditValue & CallerVerifier.GetString2(-1142687905) & nextNumber.ToString & CallerVerifier.GetString2(-1144253922)
                     End If
 
                     matchedCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
@@ -264,23 +264,23 @@ Partial Public NotInheritable Class RecordEditForm2
                         GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142771526)) & nextNumber.ToString, 10000)
                     End If
                 Loop Until matchedCount = IIf(_isLocked, 0, IIf(OriginalId > 0, 0, 1))
-                GetSecondTextBox2().EditValue = nextNumber
+                SecondTextBox2.EditValue = nextNumber
             End If
         Catch
         Finally
-            GetSeventhTextBox().Enabled = False
-            GetSecondTextBox2().Enabled = False
+            SeventhTextBox.Enabled = False
+            SecondTextBox2.Enabled = False
         End Try
     End Sub
 
     Private Sub SetEditorsEnabled(enabled As Boolean)
         Try
-            GetSecondLookUp2().Enabled = enabled
-            GetLookUpEditor().Enabled = enabled
-            GetEighthTextEdit().Enabled = enabled
-            GetGroupControl1().Enabled = enabled
-            GetThirdButton().Enabled = enabled
-            GetGroupControl2().Enabled = enabled
+            SecondLookUp2.Enabled = enabled
+            LookUpEditor.Enabled = enabled
+            EighthTextEdit.Enabled = enabled
+            _group1.Enabled = enabled
+            ThirdButton.Enabled = enabled
+            _group2.Enabled = enabled
         Catch
         End Try
     End Sub

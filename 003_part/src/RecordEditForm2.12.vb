@@ -13,7 +13,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
 
-            If GetSecondaryGridView().DataRowCount = 0 Then Exit Sub
+            If _gridView2.DataRowCount = 0 Then Exit Sub
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142686273)), TranslationModule.Translate(CallerVerifier.GetString2(-1142771077)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ApplyToAllRows(Ekremes)
             End If
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class RecordEditForm2
             answer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
             If answer = DialogResult.Yes Then
-                If FormIsValid() = False Then Return False
+                If ValidateInput() = False Then Return False
                 OnSaveClicked(Nothing, Nothing)
                 Return True
             ElseIf answer = DialogResult.No Then
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
 
             If CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144101506) Then
-                Dim linked As String = GetLinkedRecords(_recordId)
+                Dim linked As String = GetMismatchedItems(_recordId)
                 If linked.Length > 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142686205)) & CallerVerifier.GetString2(-1144108132) & linked & TranslationModule.Translate(CallerVerifier.GetString2(-1142770835)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Return False
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class RecordEditForm2
             If _isLocked And Not ignoreLock Then Return True
 
             If CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144101506) Then
-                Dim linked As String = GetLinkedDocuments(_recordId)
+                Dim linked As String = GetMismatchedAllocations(_recordId)
                 If linked.Length > 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143025677)) & CallerVerifier.GetString2(-1144108132) & linked & TranslationModule.Translate(CallerVerifier.GetString2(-1142685842)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Return False
@@ -140,10 +140,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
 
-            If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                FormLauncher.OpenLookUpEditGrid(Me, CInt(GetSearchLookUp().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetSearchLookUp(), CallerVerifier.GetString2(-1144101327))
+            If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpEditGrid(Me, CInt(SearchLookUp.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, SearchLookUp, CallerVerifier.GetString2(-1144101327))
             Else
-                FormLauncher.OpenLookUpEdit(Me, GetSearchLookUp())
+                FormLauncher.OpenLookUpEdit(Me, SearchLookUp)
             End If
         Catch ex As Exception
 
@@ -161,19 +161,19 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
 
             If ServiceRegistry.GetSlot35() Is Nothing Then
-                If Not AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
-                    If Not AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) Then
+                If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144101327)))) Then
+                    If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) Then
 
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142701901) & GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142701901) & _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
 
-                        Dim isAlternate As Boolean = DataAccess2.ExecuteScalarBool(CallerVerifier.GetString2(-1142701954) & GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262))
+                        Dim isAlternate As Boolean = DataAccess2.ExecuteScalarBool(CallerVerifier.GetString2(-1142701954) & _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262))
 
                         If DataAccess2.ExecuteScalarBool(DataAccess.ControlTypeName) Or isAlternate Then
                             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1142515696)) Then
                                 Dim titlePrefix As String = CallerVerifier.GetString2(-1142515226)
                                 If isAlternate Then titlePrefix = CallerVerifier.GetString2(-1142516163)
 
-                                Dim gridForm As New RecordGridForm60(CallerVerifier.GetString2(-1144101327), titlePrefix & CallerVerifier.GetString2(-1144346843) & GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753))), CallerVerifier.GetString2(-1144004860), Multiplier, CInt(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))), CInt(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)))), True, True, True, Nothing, isAlternate)
+                                Dim gridForm As New RecordGridForm60(CallerVerifier.GetString2(-1144101327), titlePrefix & CallerVerifier.GetString2(-1144346843) & _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753))), CallerVerifier.GetString2(-1144004860), Multiplier, CInt(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))), CInt(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)))), True, True, True, Nothing, isAlternate)
 
                                 AddOwnedForm(gridForm)
                                 gridForm.Show()
@@ -209,18 +209,18 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
 
             If rowHandle = -1 Then
-                GetSecondaryGridView().CloseEditor()
-                GetSecondaryGridView().UpdateCurrentRow()
-                rowHandle = GetSecondaryGridView().FocusedRowHandle
+                _gridView2.CloseEditor()
+                _gridView2.UpdateCurrentRow()
+                rowHandle = _gridView2.FocusedRowHandle
             End If
 
-            If Not AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(rowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) Then
+            If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(rowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) Then
 
-                LoadQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142129313), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142702028) & GetSecondaryGridView().GetRowCellValue(rowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
+                LoadQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142129313), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142702028) & _gridView2.GetRowCellValue(rowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess2.ExecuteScalarInt(LoadQuery) > 0 Then
                     If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144302546)) Then
-                        Dim selectionForm As New ItemSelectionForm(GetSecondaryGridView(), TableLoader.LoadedRows)
+                        Dim selectionForm As New ItemSelectionForm(_gridView2, TableLoader.LoadedRows)
                         AddOwnedForm(selectionForm)
                         selectionForm.Show()
                     End If
@@ -246,10 +246,10 @@ Partial Public NotInheritable Class RecordEditForm2
                 Exit Sub
             End If
 
-            If Not AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327)))) Then
-                If Not AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) Then
+            If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144101327)))) Then
+                If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) Then
 
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142129313), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143076837) & GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142129313), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143076837) & _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
 
                     If DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) > 0 Then
                         If ServiceRegistry.GetSlot31() Is Nothing Then CType(AppHost.AppHost.GetRecordForm(), Form).Show(Me)
@@ -282,14 +282,14 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
         End If
 
-        If e.KeyCode = Keys.F5 Then RefreshButtonClick(Nothing, Nothing)
+        If e.KeyCode = Keys.F5 Then RequestRefresh(Nothing, Nothing)
 
         If e.KeyCode = Keys.F6 Then OnSaveClicked(Nothing, Nothing)
 
         If e.KeyCode = Keys.F7 Then SaveButtonClick(Nothing, Nothing)
 
         If e.KeyCode = Keys.F10 And e.Alt And e.Shift Then
-            GetNinthButton().Caption = CallerVerifier.GetString2(-1144743089)
+            NinthButton.Caption = CallerVerifier.GetString2(-1144743089)
             ReplaceExisting = True
         End If
 
@@ -313,16 +313,16 @@ Partial Public NotInheritable Class RecordEditForm2
 
             ids = DataAccess2.ReadIntList(CallerVerifier.GetString2(-1142768438) & recordId.ToString() & CallerVerifier.GetString2(-1142768424))
 
-            GetProgressBarItem().Visibility = BarItemVisibility.Always
-            GetProgressRepositoryItem().Maximum = ids.Count
-            GetProgressRepositoryItem().Minimum = 0
-            GetProgressRepositoryItem().PercentView = True
-            GetProgressBarItem().EditValue = 0
-            GetProgressBarItem().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143568547))
+            _editItem1.Visibility = BarItemVisibility.Always
+            _progressRepository1.Maximum = ids.Count
+            _progressRepository1.Minimum = 0
+            _progressRepository1.PercentView = True
+            _editItem1.EditValue = 0
+            _editItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143568547))
 
             For index = 0 To ids.Count - 1
-                GetProgressBarItem().EditValue = index
-                GetProgressBarItem().Refresh()
+                _editItem1.EditValue = index
+                _editItem1.Refresh()
                 randomValue = AppHelper.GetRandomInRange(1, 5)
                 AddRowValues(ids(index), randomValue, -1D)
             Next
@@ -331,7 +331,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142701623) & ex.Message.ToString(), 10000)
         Finally
-            GetProgressBarItem().Visibility = BarItemVisibility.Never
+            _editItem1.Visibility = BarItemVisibility.Never
         End Try
 
     End Sub
@@ -346,16 +346,16 @@ Partial Public NotInheritable Class RecordEditForm2
                 answer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144832530)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
                 If answer = DialogResult.Yes Then
-                    If FormIsValid() = False Then Exit Sub
+                    If ValidateInput() = False Then Exit Sub
                     OnSaveClicked(Nothing, Nothing)
-                    ExportItem(CInt(GetFirstTextBox().Text))
+                    ExportItem(CInt(FirstTextBox.Text))
                 ElseIf answer = DialogResult.No Then
                     Exit Sub
                 ElseIf answer = DialogResult.Cancel Then
                     Exit Sub
                 End If
             Else
-                ExportItem(CInt(GetFirstTextBox().Text))
+                ExportItem(CInt(FirstTextBox.Text))
             End If
         Catch ex As Exception
 
@@ -367,11 +367,11 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142686514) & GetFirstLookUp().EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142686514) & FirstLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
             MatchCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
-            If MatchCount = 0 Then MatchCount = CInt(GetFirstLookUp().EditValue)
+            If MatchCount = 0 Then MatchCount = CInt(FirstLookUp.EditValue)
 
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & GetFirstLookUp().EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144275274) & FirstLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
             Dim sourceName As String = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144279838) & MatchCount.ToString() & CallerVerifier.GetString2(-1144100262)

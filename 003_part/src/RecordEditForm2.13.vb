@@ -69,7 +69,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
                         ' The extra check runs only when the count query returns zero.
                         If count = 0 Then
-                            If comi(itemId) = False Then
+                            If CreateRevision(itemId) = False Then
                                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143871665)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                                 result = False
                                 cancelled = True

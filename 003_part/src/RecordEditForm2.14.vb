@@ -23,7 +23,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 If DataAccess.IsDirty = True Then
                     Dim adapter As System.Data.SqlClient.SqlDataAdapter = Nothing
                     Call DataAccess.ReopenConnection(DataAccess.Connection)
-                    adapter = New System.Data.SqlClient.SqlDataAdapter(SqlCommandClass(colno), DataAccess.ConnectionString)
+                    adapter = New System.Data.SqlClient.SqlDataAdapter(BuildSummaryStatement(colno), DataAccess.ConnectionString)
                     ds = New DataSet
                     ' One adapter is reused by changing its CommandText, and each Fill adds a
                     ' table under a new name in the same DataSet.
@@ -32,19 +32,19 @@ Partial Public NotInheritable Class RecordEditForm2
                     ' Row 0 is read before the empty check further down, so a document that
                     ' returns no rows throws here and ends in the Catch instead of showing the "no
                     ' document" message.
-                    adapter.SelectCommand.CommandText = Printingb(CType(ds.Tables("xeirografesb").Rows(0).Item("ekdotisid"), Integer), CType(ds.Tables("xeirografesb").Rows(0).Item("elldskod"), Integer))
+                    adapter.SelectCommand.CommandText = BuildLinkedStatement(CType(ds.Tables("xeirografesb").Rows(0).Item("ekdotisid"), Integer), CType(ds.Tables("xeirografesb").Rows(0).Item("elldskod"), Integer))
                     adapter.Fill(ds, "ekdotis")
                     ' taxidromikokentra is filled only when the document has a value, and no
                     ' relation below uses it.
                     If Not AppHelper.IsNullOrEmptyValue(ds.Tables("xeirografesb").Rows(0).Item("taxidromikokentroid")) Then
-                        adapter.SelectCommand.CommandText = Printingb(CType(ds.Tables("xeirografesb").Rows(0).Item("taxidromikokentroid"), Integer), 0)
+                        adapter.SelectCommand.CommandText = BuildLinkedStatement(CType(ds.Tables("xeirografesb").Rows(0).Item("taxidromikokentroid"), Integer), 0)
                         adapter.Fill(ds, "taxidromikokentra")
                     End If
 
-                    adapter.SelectCommand.CommandText = Printingt(CType(ds.Tables("xeirografesb").Rows(0).Item("parametroikodikos"), Integer))
+                    adapter.SelectCommand.CommandText = BuildDetailQuery(CType(ds.Tables("xeirografesb").Rows(0).Item("parametroikodikos"), Integer))
                     adapter.Fill(ds, "parametroi")
 
-                    adapter.SelectCommand.CommandText = Printingo(colno)
+                    adapter.SelectCommand.CommandText = BuildBalanceQuery(colno)
                     adapter.Fill(ds, "lines")
 
                     adapter.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
@@ -52,29 +52,29 @@ Partial Public NotInheritable Class RecordEditForm2
 
                     System.Windows.Forms.Application.DoEvents()
                     If CStr(FormLauncher.CodeChars(0)) = "61e5a8562db05dec77562a2f" Then
-                        adapter.SelectCommand.CommandText = PrintingError1(colno)
+                        adapter.SelectCommand.CommandText = BuildItemQuery(colno)
                         adapter.Fill(ds, "lineerrors")
-                        adapter.SelectCommand.CommandText = PrintingError2(colno)
+                        adapter.SelectCommand.CommandText = BuildRateQuery(colno)
                         adapter.Fill(ds, "lineerrordescription")
                     End If
                 Else
                     Dim adapter As OleDb.OleDbDataAdapter = Nothing
                     Call DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                    adapter = New OleDbDataAdapter(SqlCommandClass(colno), DataAccess2.ConnectionString)
+                    adapter = New OleDbDataAdapter(BuildSummaryStatement(colno), DataAccess2.ConnectionString)
                     ds = New DataSet
                     adapter.Fill(ds, "xeirografesb")
 
-                    adapter.SelectCommand.CommandText = Printingb(CType(ds.Tables("xeirografesb").Rows(0).Item("ekdotisid"), Integer), CType(ds.Tables("xeirografesb").Rows(0).Item("elldskod"), Integer))
+                    adapter.SelectCommand.CommandText = BuildLinkedStatement(CType(ds.Tables("xeirografesb").Rows(0).Item("ekdotisid"), Integer), CType(ds.Tables("xeirografesb").Rows(0).Item("elldskod"), Integer))
                     adapter.Fill(ds, "ekdotis")
                     If Not AppHelper.IsNullOrEmptyValue(ds.Tables("xeirografesb").Rows(0).Item("taxidromikokentroid")) Then
-                        adapter.SelectCommand.CommandText = Printingb(CType(ds.Tables("xeirografesb").Rows(0).Item("taxidromikokentroid"), Integer), 0)
+                        adapter.SelectCommand.CommandText = BuildLinkedStatement(CType(ds.Tables("xeirografesb").Rows(0).Item("taxidromikokentroid"), Integer), 0)
                         adapter.Fill(ds, "taxidromikokentra")
                     End If
 
-                    adapter.SelectCommand.CommandText = Printingt(CType(ds.Tables("xeirografesb").Rows(0).Item("parametroikodikos"), Integer))
+                    adapter.SelectCommand.CommandText = BuildDetailQuery(CType(ds.Tables("xeirografesb").Rows(0).Item("parametroikodikos"), Integer))
                     adapter.Fill(ds, "parametroi")
 
-                    adapter.SelectCommand.CommandText = Printingo(colno)
+                    adapter.SelectCommand.CommandText = BuildBalanceQuery(colno)
                     adapter.Fill(ds, "lines")
 
                     adapter.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
@@ -82,9 +82,9 @@ Partial Public NotInheritable Class RecordEditForm2
 
                     System.Windows.Forms.Application.DoEvents()
                     If CStr(FormLauncher.CodeChars(0)) = "61e5a8562db05dec77562a2f" Then
-                        adapter.SelectCommand.CommandText = PrintingError1(colno)
+                        adapter.SelectCommand.CommandText = BuildItemQuery(colno)
                         adapter.Fill(ds, "lineerrors")
-                        adapter.SelectCommand.CommandText = PrintingError2(colno)
+                        adapter.SelectCommand.CommandText = BuildRateQuery(colno)
                         adapter.Fill(ds, "lineerrordescription")
                     End If
                 End If

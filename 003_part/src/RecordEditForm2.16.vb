@@ -131,7 +131,7 @@ Partial Public NotInheritable Class RecordEditForm2
         ' The balance is keyed on the search look-up's value, not on recordId. If EditValue is
         ' Nothing, ToString throws a NullReferenceException. This query does not branch on
         ' IsDirty.
-        balanceSql = CallerVerifier.GetString2(-1142698624) & Me.GetSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+        balanceSql = CallerVerifier.GetString2(-1142698624) & Me.SearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
         balance = DataAccess2.ExecuteScalarDecimal(balanceSql)
 
         Dim summaryAmount As Decimal = ReportExporter.CalculateSummary(recordId)
@@ -213,12 +213,12 @@ Partial Public NotInheritable Class RecordEditForm2
         ' their new values, and the later steps are skipped.
         Try
             _isModified = True
-            If GridHelper.ValidateSearchLookUpEdit(Me.GetSearchLookUp, String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(Me.SearchLookUp, String.Empty, False, False) Then
                 ' If the selection passes validation but is an empty string, nothing is loaded or
                 ' cleared, and the fields keep their earlier values.
-                If Me.GetSearchLookUp.EditValue.ToString.Length > 0 Then
+                If Me.SearchLookUp.EditValue.ToString.Length > 0 Then
                     LoadQuery = CallerVerifier.GetString2(-1142718037) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142718112), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142718141) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142718148), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294569) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142718191), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144490200) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294233), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144294223) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294271), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142717707)
-                    LoadQuery &= DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142717736), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142717767) & Me.GetSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                    LoadQuery &= DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142717736), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142717767) & Me.SearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                     If DataAccess.IsDirty Then
                         Dim reader As SqlDataReader
                         reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, LoadQuery, True)
@@ -232,32 +232,32 @@ Partial Public NotInheritable Class RecordEditForm2
                             _byteValue3 = reader.Item(CallerVerifier.GetString2(-1144293758))
                             _amount12 = reader.Item(CallerVerifier.GetString2(-1144489327))
                             PendingNumber = reader.Item(CallerVerifier.GetString2(-1144293780))
-                            Me.GetEighthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144124964))
-                            Me.GetNinthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144489298))
-                            Me.GetTwelfthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1142995988))
-                            Me.GetTenthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144105847))
+                            Me.EighthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144124964))
+                            Me.NinthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144489298))
+                            Me.TwelfthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1142995988))
+                            Me.TenthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144105847))
                             IsActive = reader.Item(CallerVerifier.GetString2(-1144913848))
                             _maxRows = reader.Item(CallerVerifier.GetString2(-1144354951))
                             ' A 0 in this column stands for no entry. The look-up is set to DBNull
                             ' so it shows empty instead of searching for key 0.
                             If reader.Item(CallerVerifier.GetString2(-1142556146)) = 0 Then
-                                Me.GetSecondaryLookUp.EditValue = DBNull.Value
+                                Me.secondaryLookUp.EditValue = DBNull.Value
                             Else
-                                Me.GetSecondaryLookUp.EditValue = reader.Item(CallerVerifier.GetString2(-1142556146))
+                                Me.secondaryLookUp.EditValue = reader.Item(CallerVerifier.GetString2(-1142556146))
                             End If
                         Else
                             ' Not found: fields are blanked and a warning is shown. Unlike the
                             ' invalid-selection path, ClearDetailFields is not called here.
-                            Me.GetEighthTextBox.Text = String.Empty
-                            Me.GetNinthTextBox.Text = String.Empty
-                            Me.GetTwelfthTextBox.Text = String.Empty
-                            Me.GetTenthTextBox.Text = String.Empty
-                            Me.GetAmountEdit.EditValue = 0
-                            Me.GetSecondLookUp.Properties.DataSource = Nothing
+                            Me.EighthTextBox.Text = String.Empty
+                            Me.NinthTextBox.Text = String.Empty
+                            Me.TwelfthTextBox.Text = String.Empty
+                            Me.TenthTextBox.Text = String.Empty
+                            Me.AmountEdit.EditValue = 0
+                            Me.SecondLookUp.Properties.DataSource = Nothing
                             _byteValue3 = 0
                             _categoryLabel = String.Empty
                             IsActive = False
-                            Me.GetSecondaryLookUp.EditValue = DBNull.Value
+                            Me.secondaryLookUp.EditValue = DBNull.Value
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Return
                         End If
@@ -270,28 +270,28 @@ Partial Public NotInheritable Class RecordEditForm2
                             _byteValue3 = oleReader.Item(CallerVerifier.GetString2(-1144293758))
                             _amount12 = oleReader.Item(CallerVerifier.GetString2(-1144489327))
                             PendingNumber = oleReader.Item(CallerVerifier.GetString2(-1144293780))
-                            Me.GetEighthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144124964))
-                            Me.GetNinthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144489298))
-                            Me.GetTwelfthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1142995988))
-                            Me.GetTenthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144105847))
+                            Me.EighthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144124964))
+                            Me.NinthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144489298))
+                            Me.TwelfthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1142995988))
+                            Me.TenthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144105847))
                             IsActive = oleReader.Item(CallerVerifier.GetString2(-1144913848))
                             _maxRows = oleReader.Item(CallerVerifier.GetString2(-1144354951))
                             If oleReader.Item(CallerVerifier.GetString2(-1142556146)) = 0 Then
-                                Me.GetSecondaryLookUp.EditValue = DBNull.Value
+                                Me.secondaryLookUp.EditValue = DBNull.Value
                             Else
-                                Me.GetSecondaryLookUp.EditValue = oleReader.Item(CallerVerifier.GetString2(-1142556146))
+                                Me.secondaryLookUp.EditValue = oleReader.Item(CallerVerifier.GetString2(-1142556146))
                             End If
                         Else
-                            Me.GetEighthTextBox.Text = String.Empty
-                            Me.GetNinthTextBox.Text = String.Empty
-                            Me.GetTwelfthTextBox.Text = String.Empty
-                            Me.GetTenthTextBox.Text = String.Empty
-                            Me.GetAmountEdit.EditValue = 0
-                            Me.GetSecondLookUp.Properties.DataSource = Nothing
+                            Me.EighthTextBox.Text = String.Empty
+                            Me.NinthTextBox.Text = String.Empty
+                            Me.TwelfthTextBox.Text = String.Empty
+                            Me.TenthTextBox.Text = String.Empty
+                            Me.AmountEdit.EditValue = 0
+                            Me.SecondLookUp.Properties.DataSource = Nothing
                             _byteValue3 = 0
                             _categoryLabel = String.Empty
                             IsActive = False
-                            Me.GetSecondaryLookUp.EditValue = DBNull.Value
+                            Me.secondaryLookUp.EditValue = DBNull.Value
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Return
                         End If
@@ -310,19 +310,19 @@ Partial Public NotInheritable Class RecordEditForm2
                     If _reinitialize Then InitializeForm()
                     ' When _keepAmount is set, the amount already in the editor stays, and the
                     ' loaded value is kept only in _amount12.
-                    If Not _keepAmount Then Me.GetAmountEdit.EditValue = _amount12
+                    If Not _keepAmount Then Me.AmountEdit.EditValue = _amount12
                     ' This uses PendingNumber as just read from the record, or 0 if nothing was
                     ' read.
                     ApplyPendingNumber()
                 End If
             Else
                 ' An invalid selection clears both the main fields and the detail fields.
-                Me.GetEighthTextBox.Text = String.Empty
-                Me.GetNinthTextBox.Text = String.Empty
-                Me.GetTwelfthTextBox.Text = String.Empty
-                Me.GetTenthTextBox.Text = String.Empty
-                Me.GetAmountEdit.EditValue = 0
-                Me.GetSecondLookUp.Properties.DataSource = Nothing
+                Me.EighthTextBox.Text = String.Empty
+                Me.NinthTextBox.Text = String.Empty
+                Me.TwelfthTextBox.Text = String.Empty
+                Me.TenthTextBox.Text = String.Empty
+                Me.AmountEdit.EditValue = 0
+                Me.SecondLookUp.Properties.DataSource = Nothing
                 _byteValue3 = 0
                 _categoryLabel = String.Empty
                 IsActive = False
@@ -341,12 +341,12 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' These are cleared only when the selection fails validation.
     ''' </summary>
     Private Sub ClearDetailFields()
-        Me.GetEleventhTextBox.Text = String.Empty
-        Me.GetDetailTextBox1.Text = String.Empty
-        Me.GetFourthTextBox2.Text = String.Empty
-        Me.GetThirdTextEdit.Text = String.Empty
-        Me.GetDetailTextBox2.Text = String.Empty
-        Me.GetSecondTextBox.Text = String.Empty
+        Me.EleventhTextBox.Text = String.Empty
+        Me.DetailTextBox1.Text = String.Empty
+        Me.FourthTextBox2.Text = String.Empty
+        Me.ThirdTextEdit.Text = String.Empty
+        Me.DetailTextBox2.Text = String.Empty
+        Me.SecondTextBox.Text = String.Empty
     End Sub
 
 End Class

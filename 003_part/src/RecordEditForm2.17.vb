@@ -12,12 +12,12 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub InitializeForm()
         Try
-            ClearFields()
-            GetSecondLookUp().Tag = CallerVerifier.GetString2(-1142054859) & GetSearchLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144242247), String.Empty, False) & CallerVerifier.GetString2(-1142104112)
-            GridHelper.BindLookUpFromFile(GetSecondLookUp(), CStr(GetSecondLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118336), String.Empty, False, 12)
+            ClearDetailFields()
+            SecondLookUp.Tag = CallerVerifier.GetString2(-1142054859) & SearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144242247), String.Empty, False) & CallerVerifier.GetString2(-1142104112)
+            GridHelper.BindLookUpFromFile(SecondLookUp, CStr(SecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118336), String.Empty, False, 12)
             Dim id As Integer = _maxRows
             If id > 0 Then
-                GetSecondLookUp().EditValue = id
+                SecondLookUp.EditValue = id
                 LoadRecordDetails(Nothing, Nothing)
             End If
         Catch
@@ -26,18 +26,18 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub LoadRecordDetails(sender As Object, e As EventArgs)
         Try
             _detailsLoaded = True
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp(), String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142038663) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142038692), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1144489928) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142038721), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142104987) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142038757), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142104995) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489844), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1144489835) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489863), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142717930) + GetSecondLookUp().EditValue.ToString + CallerVerifier.GetString2(-1142717630) + GetSearchLookUp().EditValue.ToString + CallerVerifier.GetString2(-1144051193)
+            If GridHelper.ValidateLookUpEdit(SecondLookUp, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) Then
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142038663) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142038692), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1144489928) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142038721), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142104987) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142038757), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142104995) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489844), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1144489835) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489863), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142717930) + SecondLookUp.EditValue.ToString + CallerVerifier.GetString2(-1142717630) + SearchLookUp.EditValue.ToString + CallerVerifier.GetString2(-1144051193)
                 If DataAccess.IsDirty Then
                     Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                     If reader.HasRows Then
                         reader.Read()
-                        GetEleventhTextBox().Text = reader(CallerVerifier.GetString2(-1144117404))
-                        GetFifthTextEdit().Text = reader(CallerVerifier.GetString2(-1144489344))
-                        GetFourthTextBox2().Text = reader(CallerVerifier.GetString2(-1142104759))
-                        GetThirdTextEdit().Text = reader(CallerVerifier.GetString2(-1142104741))
-                        GetSixthTextEdit().Text = reader(CallerVerifier.GetString2(-1144489285))
-                        GetSecondTextBox().Text = reader(CallerVerifier.GetString2(-1144489292))
+                        EleventhTextBox.Text = reader(CallerVerifier.GetString2(-1144117404))
+                        FifthTextEdit.Text = reader(CallerVerifier.GetString2(-1144489344))
+                        FourthTextBox2.Text = reader(CallerVerifier.GetString2(-1142104759))
+                        ThirdTextEdit.Text = reader(CallerVerifier.GetString2(-1142104741))
+                        SixthTextEdit.Text = reader(CallerVerifier.GetString2(-1144489285))
+                        SecondTextBox.Text = reader(CallerVerifier.GetString2(-1144489292))
                     End If
                     reader.Close()
                     reader = Nothing
@@ -45,25 +45,25 @@ Partial Public NotInheritable Class RecordEditForm2
                     Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                     If reader.HasRows Then
                         reader.Read()
-                        GetEleventhTextBox().Text = reader(CallerVerifier.GetString2(-1144117404))
-                        GetFifthTextEdit().Text = reader(CallerVerifier.GetString2(-1144489344))
-                        GetFourthTextBox2().Text = reader(CallerVerifier.GetString2(-1142104759))
-                        GetThirdTextEdit().Text = reader(CallerVerifier.GetString2(-1142104741))
-                        GetSixthTextEdit().Text = reader(CallerVerifier.GetString2(-1144489285))
-                        GetSecondTextBox().Text = reader(CallerVerifier.GetString2(-1144489292))
+                        EleventhTextBox.Text = reader(CallerVerifier.GetString2(-1144117404))
+                        FifthTextEdit.Text = reader(CallerVerifier.GetString2(-1144489344))
+                        FourthTextBox2.Text = reader(CallerVerifier.GetString2(-1142104759))
+                        ThirdTextEdit.Text = reader(CallerVerifier.GetString2(-1142104741))
+                        SixthTextEdit.Text = reader(CallerVerifier.GetString2(-1144489285))
+                        SecondTextBox.Text = reader(CallerVerifier.GetString2(-1144489292))
                     End If
                     reader.Close()
                     reader = Nothing
                 End If
             Else
-                ClearFields()
+                ClearDetailFields()
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460322) + ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub AddRow(sender As Object, e As EventArgs)
-        GetSecondaryGridView().AddNewRow()
+        _gridView2.AddNewRow()
     End Sub
     Private Sub OnGridKeyDown(sender As Object, e As KeyEventArgs)
         If e.KeyCode = Keys.Delete Then DeleteSelectedRows(Nothing, Nothing)
@@ -72,9 +72,9 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Function HasInconsistentSelection() As Boolean
         Try
             Dim ids As New List(Of String)
-            For id As Integer = 0 To GetSecondaryGridView().SelectedRowsCount - 1
-                If GetSecondaryGridView().IsGroupRow(GetSecondaryGridView().GetSelectedRows()(id)) Then Continue For
-                Dim row As DataRow = GetSecondaryGridView().GetDataRow(GetSecondaryGridView().GetSelectedRows()(id))
+            For id As Integer = 0 To _gridView2.SelectedRowsCount - 1
+                If _gridView2.IsGroupRow(_gridView2.GetSelectedRows()(id)) Then Continue For
+                Dim row As DataRow = _gridView2.GetDataRow(_gridView2.GetSelectedRows()(id))
                 If row(CallerVerifier.GetString2(-1144506837)) Is DBNull.Value Then Continue For
                 If row(CallerVerifier.GetString2(-1144506837)) > 0 Then
                     ids.Add(row(CallerVerifier.GetString2(-1144506837)))
@@ -101,9 +101,9 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Function CountRowsWithValue(value As Integer) As Integer
         Try
             Dim count As Integer = 0
-            For id As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
-                If GetSecondaryGridView().GetRowCellValue(id, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then Continue For
-                If GetSecondaryGridView().GetRowCellValue(id, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))) = value Then
+            For id As Integer = 0 To _gridView2.DataRowCount - 1
+                If _gridView2.GetRowCellValue(id, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then Continue For
+                If _gridView2.GetRowCellValue(id, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))) = value Then
                     count += 1
                 End If
             Next
@@ -114,12 +114,12 @@ Partial Public NotInheritable Class RecordEditForm2
     End Function
     Private Sub DeleteSelectedRows(sender As Object, e As EventArgs)
         Try
-            If GetSecondaryGridView().IsGroupRow(GetSecondaryGridView().FocusedRowHandle) And GetSecondaryGridView().SelectedRowsCount = 1 Then
+            If _gridView2.IsGroupRow(_gridView2.FocusedRowHandle) And _gridView2.SelectedRowsCount = 1 Then
                 Dim [handles] As New List(Of Integer)
-                GridHelper.CollectLeafRowHandles(GetSecondaryGridView(), GetSecondaryGridView().FocusedRowHandle, [handles], True)
-                GetSecondaryGridView().ClearSelection()
+                GridHelper.CollectLeafRowHandles(_gridView2, _gridView2.FocusedRowHandle, [handles], True)
+                _gridView2.ClearSelection()
                 For i As Integer = 0 To [handles].Count - 1
-                    GetSecondaryGridView().SelectRow([handles](i))
+                    _gridView2.SelectRow([handles](i))
                 Next
             End If
             If HasInconsistentSelection() Then
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 Exit Sub
             End If
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Exit Sub
-            GridHelper.DeleteSelectedRowsWithSync(GetSecondaryGridView(), _pendingNotes, _keyField, _selectedIds, _amounts, _isLocked, 2)
+            GridHelper.DeleteSelectedRowsWithSync(_gridView2, _pendingNotes, _keyField, _selectedIds, _amounts, _isLocked, 2)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143790566) + ex.Message.ToString, 10000)
         Finally
@@ -135,10 +135,10 @@ Partial Public NotInheritable Class RecordEditForm2
         End Try
     End Sub
     Private Sub SelectAllRows(sender As Object, e As EventArgs)
-        GetSecondaryGridView().SelectAll()
+        _gridView2.SelectAll()
     End Sub
     Private Sub OnClearSelection(sender As Object, e As EventArgs)
-        GetSecondaryGridView().ClearSelection()
+        _gridView2.ClearSelection()
     End Sub
     Private Sub OnFilterCloseUp(sender As Object, e As CloseUpEventArgs)
         _findFilterText = DirectCast(DirectCast(sender, SearchLookUpEdit).Properties.View, ColumnView).FindFilterText

@@ -52,13 +52,13 @@ Partial Public NotInheritable Class RecordEditForm2
                 _flag13 = True
                 ' Writes _existingCount into the cell that is later read as the product id. No
                 ' _flag11 is set first, so the change event from this write is not swallowed.
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)), _existingCount)
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)), _existingCount)
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1143027767) Then '选择产品型号
                 ' An empty cell leaves productId at 0, which sends the flow to the clearing branch
                 ' further down.
                 productId = 0 '清空当前行产品序号
-                If AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) = False Then
-                    productId = GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))
+                If AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) = False Then
+                    productId = _gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))
                 End If
                 If productId > 0 Then
                     ' When this check is True, the row is replaced rather than filled: the
@@ -73,13 +73,13 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' -2147483647 is the DevExpress new-item row handle. A row still being
                         ' added is dropped without asking.
                         If e.RowHandle = -2147483647 Then
-                            GetSecondaryGridView().DeleteRow(e.RowHandle)
+                            _gridView2.DeleteRow(e.RowHandle)
                             SetActiveRow(productId, False)
                         Else
                             ' Only Yes deletes. No and Cancel both leave the row and its product
                             ' as they are, and nothing else in this branch runs.
                             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142783550)), TranslationModule.Translate(CallerVerifier.GetString2(-1142783727)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.Yes Then
-                                GetSecondaryGridView().DeleteRow(e.RowHandle)
+                                _gridView2.DeleteRow(e.RowHandle)
                                 SetActiveRow(productId, False)
                             End If
                         End If
@@ -147,9 +147,9 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' The linked text is looked up only for a positive id. Zero or a negative
                         ' id gives an empty string.
                         If _number11 > 0 Then
-                            _linkedText = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144311230) + _number11.ToString)
+                            _stringValue19 = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144311230) + _number11.ToString)
                         Else
-                            _linkedText = String.Empty
+                            _stringValue19 = String.Empty
                         End If
 
                         ' _flag13 is set only by the code-entry branch above. In that case the
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class RecordEditForm2
                             End If
 
                             _flag11 = True
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)), _stringValue1)
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753)), _stringValue1)
                             ' _number1 is a field, so when the lookup finds no row it still holds
                             ' the previous product's unit. Only a 0 falls back to the product's
                             ' own unit.
@@ -209,8 +209,8 @@ Partial Public NotInheritable Class RecordEditForm2
                             End If
 
                             _flag11 = True
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)), _number1)
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)), unitFactor)
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212466)), _number1)
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)), unitFactor)
                         Else
                             matchedId = 0
                             ' The filter lookup runs only when _findFilterText is set. Without a
@@ -222,17 +222,17 @@ Partial Public NotInheritable Class RecordEditForm2
                             End If
                             If matchedId = 0 Then
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)), xh)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753)), xh)
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)), unitId)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212466)), unitId)
                                 ' _flag7 is True while the factor is written, so the conversion
                                 ' branch further down skips that write.
                                 _flag7 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)), 1)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)), 1)
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143016827)), _linkedText)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143016827)), _stringValue19)
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144397672)), _number11)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144397672)), _number11)
                             Else
                                 ' Same read as the code-entry lookup, but keyed by the matched id
                                 ' instead of by text.
@@ -275,19 +275,19 @@ Partial Public NotInheritable Class RecordEditForm2
                                 End If
 
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)), _stringValue1)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753)), _stringValue1)
                                 If _number1 = 0 Then
                                     _number1 = unitId
                                 End If
 
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)), _number1)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212466)), _number1)
                                 _flag7 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)), unitFactor)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)), unitFactor)
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143016827)), _linkedText)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143016827)), _stringValue19)
                                 _flag11 = True
-                                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144397672)), _number11)
+                                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144397672)), _number11)
                             End If
                         End If
                         ' With ActiveState 0 the unit price written below is always 0.
@@ -307,20 +307,20 @@ Partial Public NotInheritable Class RecordEditForm2
                         _flag11 = True
                         ' This percentage cell is read back below as _amount2, so it must be
                         ' written before the gross price is computed.
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)), _amount4)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144125052)), _amount4)
 
                         _flag11 = True
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
 
                         '写入单价
                         _flag11 = True
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)), unitPrice)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144229648)), unitPrice)
 
                         _flag11 = True
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143016827)), _linkedText)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143016827)), _stringValue19)
 
                         _flag11 = True
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144397672)), _number11)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144397672)), _number11)
 
                         Dim warehouseId As Integer = 0
                         Dim shlCompanyId As Integer = 0
@@ -329,12 +329,12 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' warehouse or company lookup that fails validation is passed as 0.
                         If CategoryLabel.Length > 0 And _publicFlag1 And _number5 > 0 And IsActive = True Then
 
-                            If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) = True Then
-                                warehouseId = GetSearchLookUp().EditValue
+                            If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) = True Then
+                                warehouseId = SearchLookUp.EditValue
                             End If
 
-                            If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) = True Then
-                                shlCompanyId = GetFirstLookUp().EditValue
+                            If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) = True Then
+                                shlCompanyId = FirstLookUp.EditValue
                             End If
 
                             _amount1 = ExportHelper.QueryDecimal(productId, warehouseId, shlCompanyId, _number5)
@@ -347,28 +347,28 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' status text; otherwise, or when the special price is negative, use 0.
                         If CategoryLabel.Length > 0 And _amount1 = 0 Then
                             _flag11 = True
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(minPrice, FormLauncher.RoundingDigits))
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(minPrice, FormLauncher.RoundingDigits))
                         ElseIf CategoryLabel.Length > 0 And _amount1 > 0 Then
                             _flag11 = True
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(_amount1, FormLauncher.RoundingDigits))
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(_amount1, FormLauncher.RoundingDigits))
                             _flag11 = True
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)), ExportHelper.BuildStatusSql(productId, warehouseId, _number5))
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123118)), ExportHelper.BuildStatusSql(productId, warehouseId, _number5))
                         Else
                             _flag11 = True
-                            GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), 0)
+                            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), 0)
                         End If
 
-                        _amount2 = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052))), 8)
+                        _amount2 = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144125052))), 8)
 
                         ' Gross = net + net × rate / 100, rounded half away from zero. For
                         ' example, net 1.50 at rate 3 gives 1.545, which becomes 1.55 at 2 digits.
-                        _amount3 = Math.Round(AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (_amount2 / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                        _amount3 = Math.Round(AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (_amount2 / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
                         ' No _flag11 is set before this write, so the change event it raises is
                         ' not swallowed.
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)), _amount3)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212110)), _amount3)
 
                         '增加一个空白行
-                        If GetSecondaryGridView().IsNewItemRow(e.RowHandle) Then
+                        If _gridView2.IsNewItemRow(e.RowHandle) Then
                             RefreshGroupSelection(e.RowHandle)
                         End If
 
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' conversion again. After this write the factor cell holds 1, whatever
                         ' factor was written above.
                         _flag7 = False
-                        GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)), 1)
+                        _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)), 1)
 
                     End If
 
@@ -385,38 +385,38 @@ Partial Public NotInheritable Class RecordEditForm2
                     ' A product id of 0 empties the row: texts and ids become DBNull, and numeric
                     ' cells become 0.
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)), DBNull.Value)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753)), DBNull.Value)
 
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)), DBNull.Value)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212466)), DBNull.Value)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362181)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143362181)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362161)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143362161)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362093)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143362093)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144122903)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144122903)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)), 0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144125052)), 0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
 
                     '写入单价
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144229648)), 0.0)
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
 
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
 
                     '写入超低报价
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)), 0.0)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212110)), 0.0)
 
                 End If
 
@@ -425,13 +425,13 @@ Partial Public NotInheritable Class RecordEditForm2
                     ' Only a pick from the list clears this cell. When the code was typed in, its
                     ' value is kept.
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144309511)), DBNull.Value)
+                    _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144309511)), DBNull.Value)
                 End If
                 ' Focus moves to the unit column, the row is committed, and the editor opens there
                 ' for the next entry.
-                GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466))
-                GetSecondaryGridView().UpdateCurrentRow()
-                GetSecondaryGridView().ShowEditor()
+                _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144212466))
+                _gridView2.UpdateCurrentRow()
+                _gridView2.ShowEditor()
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225093) Then
 
@@ -446,7 +446,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     If FormLauncher.CodeChars(0) = CallerVerifier.GetString2(-1144101506) Then
                         LoadRowDetails(e.RowHandle)
                         If Multiplier <> 0 Then
-                            ApplyMultiplier(e.RowHandle)
+                            OpenItemSelection(e.RowHandle)
                         End If
                     End If
 
@@ -462,14 +462,14 @@ Partial Public NotInheritable Class RecordEditForm2
                 RecalculateRowTotal(e.RowHandle)
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225128) Then
-                _amount2 = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052))), 8)
+                _amount2 = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144125052))), 8)
 
                 ' Same gross formula as above, but Math.Round without a mode rounds half to even,
                 ' so 1.545 gives 1.54 here.
-                _amount3 = Math.Round(AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (_amount2 / 100), FormLauncher.RoundingDigits)
+                _amount3 = Math.Round(AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (_amount2 / 100), FormLauncher.RoundingDigits)
 
                 _flag11 = True
-                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)), _amount3)
+                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212110)), _amount3)
                 RecalculateRowAmounts(e.RowHandle)
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225173) Then
@@ -480,12 +480,12 @@ Partial Public NotInheritable Class RecordEditForm2
                 RecalculateRowAmounts(e.RowHandle)
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144225154) Then
-                _amount2 = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052))), 8)
+                _amount2 = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144125052))), 8)
                 '输入金额自动计算超低报价单价
                 _amount3 = Math.Round(AppHelper.ParseRoundedDecimal(e.Value, FormLauncher.RoundingDigits) / (1 + (_amount2 / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
 
                 _flag11 = True
-                GetSecondaryGridView().SetRowCellValue(e.RowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), _amount3)
+                _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), _amount3)
                 RecalculateRowAmounts(e.RowHandle)
 
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1144886021) Then

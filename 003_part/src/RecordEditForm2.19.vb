@@ -16,15 +16,15 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim tekort As Decimal = 0
 
             Dim procent As Decimal = 0
-            prijs_ink = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Inkoop")), FormLauncher.RoundingDigits)
-            tekort = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Tekort")), FormLauncher.RoundingDigits)
+            prijs_ink = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Inkoop")), FormLauncher.RoundingDigits)
+            tekort = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Tekort")), FormLauncher.RoundingDigits)
             If prijs_ink = 0 Then
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Procent"), 0.0)
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Procent"), 0.0)
             Else
                 procent = Math.Round((tekort * 100) / prijs_ink, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
 
 
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Procent"), procent)
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Procent"), procent)
             End If
 
 
@@ -69,15 +69,15 @@ Partial Public NotInheritable Class RecordEditForm2
 
             Dim cCol1 As GridColumn
             Dim xxprijs As Decimal
-            cCol1 = GetSecondaryGridView().Columns.ColumnByFieldName("inkoop")
-            xxprijs = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, cCol1), FormLauncher.RoundingDigits)
+            cCol1 = _gridView2.Columns.ColumnByFieldName("inkoop")
+            xxprijs = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, cCol1), FormLauncher.RoundingDigits)
             ' The rate is read with 8 digits, not FormLauncher.RoundingDigits, so it keeps its
             ' full precision.
-            _amount2 = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("procent")), 8)
+            _amount2 = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("procent")), 8)
             _amount3 = Math.Round(xxprijs + xxprijs * (_amount2 / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
 
             _flag11 = True
-            GetSecondaryGridView().SetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Prijs"), _amount3)
+            _gridView2.SetRowCellValue(rowIndex, _gridView2.Columns("Prijs"), _amount3)
 
         Catch
 
@@ -113,18 +113,18 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim aankoop_bedrag As Decimal
             Dim x_bedrag As Decimal = 0
 
-            x_bedrag = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("prijs")), FormLauncher.RoundingDigits)
+            x_bedrag = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("prijs")), FormLauncher.RoundingDigits)
 
-            _amount2 = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("procent")), 8)
-            procent = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Totaalbedrag")), FormLauncher.RoundingDigits) / (1 + (_amount2 / 100))
+            _amount2 = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("procent")), 8)
+            procent = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Totaalbedrag")), FormLauncher.RoundingDigits) / (1 + (_amount2 / 100))
             procent = procent - x_bedrag
 
             ' A Procent of 100 makes the divisor 0. The exception then ends in the alert, and no
             ' column is written.
-            bedrag = procent / (1 - (AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Procent")), FormLauncher.RoundingDigits) / 100))
+            bedrag = procent / (1 - (AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Procent")), FormLauncher.RoundingDigits) / 100))
 
-            aantal = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal")), FormLauncher.RoundingDigits)
-            aankoop_bedrag = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop")), FormLauncher.RoundingDigits)
+            aantal = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal")), FormLauncher.RoundingDigits)
+            aankoop_bedrag = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop")), FormLauncher.RoundingDigits)
 
             ' When only the quantity is missing it is solved from inkoop, otherwise inkoop is
             ' solved from the quantity. When both are zero, Aantal becomes 1 and inkoop takes the
@@ -132,18 +132,18 @@ Partial Public NotInheritable Class RecordEditForm2
             If aankoop_bedrag <> 0 And aantal = 0 Then
                 ' With no MidpointRounding argument this rounds halves to even, unlike the other
                 ' writes in this file.
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal"), Math.Round(bedrag / aankoop_bedrag, FormLauncher.RoundingDigits))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal"), Math.Round(bedrag / aankoop_bedrag, FormLauncher.RoundingDigits))
             ElseIf aankoop_bedrag = 0 And aantal <> 0 Then
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits))
 
             ElseIf aankoop_bedrag <> 0 And aantal <> 0 Then
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits))
 
             Else
 
                 _flag11 = True
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal"), 1)
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop"), Math.Round(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Totaalbedrag")), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal"), 1)
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop"), Math.Round(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Totaalbedrag")), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
 
             End If
 
@@ -172,27 +172,27 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim x_bedrag As Decimal = 0
 
 
-            x_bedrag = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("prijs")), FormLauncher.RoundingDigits)
+            x_bedrag = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("prijs")), FormLauncher.RoundingDigits)
 
-            bedrag = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Inkoop")), FormLauncher.RoundingDigits)
+            bedrag = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Inkoop")), FormLauncher.RoundingDigits)
             bedrag = bedrag - x_bedrag
 
-            aantal = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal")), FormLauncher.RoundingDigits)
-            aankoop_bedrag = Math.Round(AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop")), FormLauncher.RoundingDigits), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+            aantal = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal")), FormLauncher.RoundingDigits)
+            aankoop_bedrag = Math.Round(AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop")), FormLauncher.RoundingDigits), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
 
             If aankoop_bedrag <> 0 And aantal = 0 Then
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal"), Math.Round(bedrag / aankoop_bedrag, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal"), Math.Round(bedrag / aankoop_bedrag, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             ElseIf aankoop_bedrag = 0 And aantal <> 0 Then
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
 
             ElseIf aankoop_bedrag <> 0 And aantal <> 0 Then
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop"), Math.Round(bedrag / aantal, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
 
             Else
 
                 _flag11 = True
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Aantal"), 1.0)
-                GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("inkoop"), Math.Round(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("Totaalbedrag")), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Aantal"), 1.0)
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("inkoop"), Math.Round(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Totaalbedrag")), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
 
             End If
 
@@ -213,8 +213,8 @@ Partial Public NotInheritable Class RecordEditForm2
 
 
             Dim prijs As Decimal = 0
-            prijs = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("gr")), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("pl")), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("extra")), FormLauncher.RoundingDigits)
-            GetSecondaryGridView().SetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Procent"), Math.Round(prijs, 2, MidpointRounding.AwayFromZero))
+            prijs = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("gr")), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("pl")), FormLauncher.RoundingDigits) + AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("extra")), FormLauncher.RoundingDigits)
+            _gridView2.SetRowCellValue(rowIndex, _gridView2.Columns("Procent"), Math.Round(prijs, 2, MidpointRounding.AwayFromZero))
 
 
         Catch
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' other within this call. Example: Aantal 2, inkoop 50, prijs 5 and a rate of 10 give 100
     ''' purchase, 10 discount and 10 extra. That makes 100 net, 10 VAT and 110 total.
     ''' </summary>
-    Private Sub RecalculateRowAmounts(rowIndex As Integer)
+    Public Sub RecalculateRowAmounts(rowIndex As Integer)
 
         Try
             Dim prijs_ink As Decimal = 0
@@ -241,31 +241,31 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim waarde_x As Decimal = 0
 
 
-            waarde_x = Math.Round(AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("prijs")), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            waarde_x = Math.Round(AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("prijs")), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
 
 
-            prijs_ink = Math.Round(AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("inkoop")), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            prijs_ink = Math.Round(AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("Aantal")), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("inkoop")), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
 
-            txt = Math.Round(prijs_ink * (AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Procent")), FormLauncher.RoundingDigits) / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            txt = Math.Round(prijs_ink * (AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("Procent")), FormLauncher.RoundingDigits) / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
 
             ' Each step is rounded to FormLauncher.TaxPrecision, so the total is built from
             ' already rounded parts.
             bedr = Math.Round(prijs_ink - txt + waarde_x, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
-            btw = Math.Round(bedr * (AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns("procent")), 8) / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            btw = Math.Round(bedr * (AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns("procent")), 8) / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
             btwtot = Math.Round(bedr + btw, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
 
             _flag11 = True
-            GetSecondaryGridView().SetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Inkoop"), Math.Round(prijs_ink, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
+            _gridView2.SetRowCellValue(rowIndex, _gridView2.Columns("Inkoop"), Math.Round(prijs_ink, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
 
             _flag11 = True
-            GetSecondaryGridView().SetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Tekort"), Math.Round(txt, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
+            _gridView2.SetRowCellValue(rowIndex, _gridView2.Columns("Tekort"), Math.Round(txt, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
 
             _flag11 = True
-            GetSecondaryGridView().SetRowCellValue(rowIndex, GetSecondaryGridView().Columns("btwbedrag"), btw)
+            _gridView2.SetRowCellValue(rowIndex, _gridView2.Columns("btwbedrag"), btw)
 
 
             _flag11 = True
-            GetSecondaryGridView().SetRowCellValue(rowIndex, GetSecondaryGridView().Columns("Totaalbedrag"), btwtot)
+            _gridView2.SetRowCellValue(rowIndex, _gridView2.Columns("Totaalbedrag"), btwtot)
 
 
         Catch ex As Exception
@@ -302,10 +302,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 controle = False
 
-                For Ytel_ = 0 To GetSecondaryGridView().DataRowCount - 1
-                    If AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(Ytel_, GetSecondaryGridView().Columns("rij"))) = False Then
+                For Ytel_ = 0 To _gridView2.DataRowCount - 1
+                    If AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(Ytel_, _gridView2.Columns("rij"))) = False Then
 
-                        If GetSecondaryGridView().GetRowCellValue(Ytel_, GetSecondaryGridView().Columns("rij")) = InttmpID Then
+                        If _gridView2.GetRowCellValue(Ytel_, _gridView2.Columns("rij")) = InttmpID Then
                             controle = True
                         End If
                     End If

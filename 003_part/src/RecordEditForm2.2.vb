@@ -65,6 +65,8 @@ Partial Public NotInheritable Class RecordEditForm2
     Private _amount12 As Decimal = 0D
     Private _flag15 As Boolean = True
     Private _flag16 As Boolean = False
+    ' Set, the window closes without the unsaved-changes prompt and the totals check; no piece declared it.
+    Private _skipCloseCheck As Boolean = False
 
     ''' <summary>
     ''' Only isLocked is required; every other argument may arrive as Nothing or empty, and recordId
@@ -141,10 +143,103 @@ Partial Public NotInheritable Class RecordEditForm2
         Me.entryText23 = New DevExpress.XtraEditors.TextEdit()
         Me.entryText24 = New DevExpress.XtraEditors.TextEdit()
         Me._barManager = New DevExpress.XtraBars.BarManager(Me.components)
+        Me._bar1 = New DevExpress.XtraBars.Bar()
+        Me._bar2 = New DevExpress.XtraBars.Bar()
+        Me._grid1 = New DevExpress.XtraGrid.GridControl()
+        Me._gridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._editItem1 = New DevExpress.XtraBars.BarEditItem()
+        Me._progressRepository1 = New DevExpress.XtraEditors.Repository.RepositoryItemProgressBar()
+        Me._calc1 = New DevExpress.XtraEditors.CalcEdit()
+        Me._group1 = New DevExpress.XtraEditors.GroupControl()
+        Me._group2 = New DevExpress.XtraEditors.GroupControl()
         Me._dock1 = New DevExpress.XtraBars.BarDockControl()
         Me._dock2 = New DevExpress.XtraBars.BarDockControl()
         Me._dock3 = New DevExpress.XtraBars.BarDockControl()
         Me._dock4 = New DevExpress.XtraBars.BarDockControl()
+        Me.FirstLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DateEditor = New DevExpress.XtraEditors.DateEdit()
+        Me.TimeEditor = New DevExpress.XtraEditors.TimeEdit()
+        Me.SeventhTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTextBox2 = New DevExpress.XtraEditors.TextEdit()
+        Me.NotesMemo2 = New DevExpress.XtraEditors.MemoEdit()
+        Me.SearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.ContinueButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.FirstTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.EighthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.NinthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.TwelfthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.TenthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.EleventhTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.DetailTextBox1 = New DevExpress.XtraEditors.TextEdit()
+        Me.DetailTextBox2 = New DevExpress.XtraEditors.TextEdit()
+        Me.FourthTextBox2 = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirdTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FirstTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SixthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirdTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.FifthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.FourthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.EighthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OperatingCostTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraFieldEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.InvoiceTotalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SixthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FifthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FourthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.VatTotalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.LookUpEditor = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpSelector = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DescriptionSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.NinthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FirstCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.RateEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.RateEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.CodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.InfoEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.InfoEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.ValueEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RateEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirteenthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.TenthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.EleventhTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.BaseAmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraEntry1 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraEntry2 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraEntry3 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraEntry4 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraEntry5 = New DevExpress.XtraEditors.TextEdit()
+        Me.TotalTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.VatRateTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.SurchargeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTabPage2 = New DevExpress.XtraTab.XtraTabPage()
+        Me.FirstMenuItem = New ToolStripMenuItem()
+        Me.NinthButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.SeventhButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.ToolbarSubMenu = New DevExpress.XtraBars.BarSubItem()
+        Me.FifthButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.StatusItemThree = New DevExpress.XtraBars.BarStaticItem()
+        Me.RowIndexStatusItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.ToolbarCheckItem = New DevExpress.XtraBars.BarCheckItem()
+        Me.ThirdButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.EleventhToolbarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.TwelfthToolbarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.NinthToolbarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.TenthToolbarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.ThirdBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.FifthBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.SixthBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.EighthButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.FirstButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.SecondButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.FourthButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.BaseAmountItem = New DevExpress.XtraBars.BarEditItem()
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.AutoScroll = True
@@ -154,6 +249,26 @@ Partial Public NotInheritable Class RecordEditForm2
             Me.entryText11, Me.entryText12, Me.entryText13, Me.entryText14, Me.entryText15, Me.entryText16,
             Me.entryText17, Me.entryText18, Me.entryText19, Me.entryText20, Me.entryText21, Me.entryText22,
             Me.entryText23, Me.entryText24})
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.FirstLookUp, Me.DateEditor, Me.TimeEditor, Me.SeventhTextBox, Me.SecondTextBox2, Me.NotesMemo2,
+            Me.SearchLookUp, Me.ContinueButton, Me.FirstTextBox, Me.EighthTextBox, Me.NinthTextBox, Me.TwelfthTextBox,
+            Me.TenthTextBox, Me.AmountEdit, Me.SecondLookUp2, Me.SecondLookUp, Me.EleventhTextBox, Me.DetailTextBox1,
+            Me.DetailTextBox2, Me.FourthTextBox2, Me.ThirdTextEdit, Me.SecondTextBox, Me.SecondTextEdit, Me.FirstTextEdit,
+            Me.SixthTextBox, Me.ThirdTextBox, Me.FifthTextBox, Me.FourthTextBox, Me.EighthTextEdit, Me.OperatingCostTextEdit,
+            Me.ExtraFieldEdit, Me.InvoiceTotalEdit, Me.SixthTextEdit, Me.FifthTextEdit, Me.FourthTextEdit, Me.VatTotalEdit,
+            Me.LookUpEditor, Me.LookUpSelector, Me.DescriptionSearchLookUp, Me.NinthTextEdit, Me.FirstCheckBox, Me.RateEdit1,
+            Me.RateEdit2, Me.CodeEdit, Me.InfoEdit1, Me.InfoEdit2, Me.ValueEdit, Me.RateEdit,
+            Me.ThirteenthTextBox, Me.TenthTextEdit, Me.EleventhTextEdit, Me.BaseAmountEdit, Me.ExtraEntry1, Me.ExtraEntry2,
+            Me.ExtraEntry3, Me.ExtraEntry4, Me.ExtraEntry5, Me.TotalTextEdit, Me.VatRateTextEdit, Me.SecondCheckBox,
+            Me.SurchargeEdit, Me.ReferenceEdit})
+        Me._grid1.MainView = Me._gridView2
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._grid1, Me._calc1, Me._group1, Me._group2})
+        Dim tabs As New DevExpress.XtraTab.XtraTabControl()
+        tabs.TabPages.Add(Me.SecondTabPage2)
+        layout.Controls.Add(tabs)
+        Me._editItem1.Edit = Me._progressRepository1
+        Me._barManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me._bar1, Me._bar2})
+        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me._editItem1, Me.NinthButton, Me.SeventhButton, Me.ToolbarSubMenu, Me.FifthButton, Me.StatusItemThree, Me.RowIndexStatusItem, Me.ToolbarCheckItem, Me.ThirdButton, Me.EleventhToolbarButton, Me.TwelfthToolbarButton, Me.NinthToolbarButton, Me.TenthToolbarButton, Me.ThirdBarButton, Me.FifthBarButton, Me.SixthBarButton, Me.EighthButton, Me.FirstButton, Me.SecondButton, Me.FourthButton, Me.BaseAmountItem})
+        Me._bar1.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me._editItem1, Me.NinthButton, Me.SeventhButton, Me.ToolbarSubMenu, Me.FifthButton, Me.StatusItemThree, Me.RowIndexStatusItem, Me.ToolbarCheckItem, Me.ThirdButton, Me.EleventhToolbarButton, Me.TwelfthToolbarButton, Me.NinthToolbarButton, Me.TenthToolbarButton, Me.ThirdBarButton, Me.FifthBarButton, Me.SixthBarButton, Me.EighthButton, Me.FirstButton, Me.SecondButton, Me.FourthButton, Me.BaseAmountItem})
         Me.Controls.Add(layout)
         Me._dock1.Dock = System.Windows.Forms.DockStyle.Top
         Me._barManager.DockControls.Add(Me._dock1)

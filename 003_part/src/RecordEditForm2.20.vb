@@ -20,24 +20,24 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             If _isLocked = True Then
                 _flag11 = True
-                GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144101327)), GenerateUniqueId())
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144101327)), GenerateUniqueId())
             End If
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0)
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123361)), 0)
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1143362181)), 0)
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143362181)), 0)
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1143362161)), 0)
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143362161)), 0)
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1143362093)), 0)
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1143362093)), 0)
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144746504)), Ekremes)
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144746504)), Ekremes)
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144506837)), DBNull.Value)
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144506837)), DBNull.Value)
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(GetSecondaryGridView.FocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144745529)), CallerVerifier.GetString2(-1143014879))
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144745529)), CallerVerifier.GetString2(-1143014879))
             _flag11 = True
-            GetSecondaryGridView.SetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144229648)), 0R)
+            _gridView2.SetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144229648)), 0R)
         Catch
         End Try
     End Sub
@@ -59,22 +59,22 @@ Partial Public NotInheritable Class RecordEditForm2
             If MinLevel = 2 Then GridHelper.ValidateNonZeroDecimal(ctlView, CallerVerifier.GetString2(-1144113078), e) Else GridHelper.ValidateColumnNotEmpty(ctlView, CallerVerifier.GetString2(-1144113078), e, True)
             If MaxLevel = 2 Then
                 Dim stockAmount As Decimal = 0D
-                If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp, String.Empty, False, False) Then
-                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) & GetSecondaryGridView.GetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1142773413) & GetPrimaryLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
+                If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) Then
+                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) & _gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1142773413) & primaryLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Else
-                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & GetSecondaryGridView.GetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1144100262))
+                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & _gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1144100262))
                 End If
-                Dim quantity As Decimal = AppHelper.ParseRoundedDecimal(GetSecondaryGridView.GetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))), 8)
-                Dim quantityText As String = GetSecondaryGridView.GetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)))
+                Dim quantity As Decimal = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))), 8)
+                Dim quantityText As String = _gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)))
                 _savedQuantity = 0D
-                If _isLocked = False Then If GetSecondaryGridView.GetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then _savedQuantity = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142716936) & GetSecondaryGridView.GetRowCellValue(e.RowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))).ToString & CallerVerifier.GetString2(-1144100262))
+                If _isLocked = False Then If _gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then _savedQuantity = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142716936) & _gridView2.GetRowCellValue(e.RowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))).ToString & CallerVerifier.GetString2(-1144100262))
                 If stockAmount - ((quantity - _savedQuantity) * Multiplier) < 0 Then
                     e.Valid = False
-                    If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp, String.Empty, False, False) Then DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1142782393)) & CallerVerifier.GetString2(-1144118488) & GetPrimaryLookUp.Text Else DataAccess.ControlTypeName = String.Empty
-                    GetSecondaryGridView.SetColumnError(GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142717044)), quantityText, DataAccess.ControlTypeName, stockAmount, quantity))
+                    If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) Then DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1142782393)) & CallerVerifier.GetString2(-1144118488) & primaryLookUp.Text Else DataAccess.ControlTypeName = String.Empty
+                    _gridView2.SetColumnError(_gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142717044)), quantityText, DataAccess.ControlTypeName, stockAmount, quantity))
                 Else
                     e.Valid = True
-                    GetSecondaryGridView.SetColumnError(GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)), "")
+                    _gridView2.SetColumnError(_gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)), "")
                 End If
             End If
         Catch
@@ -112,10 +112,10 @@ Partial Public NotInheritable Class RecordEditForm2
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143873081) & ex.Message.ToString, 10000)
         End Try
         Try
-            If TypeOf GetSecondaryGridView.FocusedColumn.Tag Is Integer Then
-                If TypeOf GetSecondaryGridView.ActiveEditor Is TextEdit Then
-                    Dim textProperties As RepositoryItemTextEdit = CType(GetSecondaryGridView.ActiveEditor, TextEdit).Properties
-                    Dim focusedColumn As GridColumn = GetSecondaryGridView.FocusedColumn
+            If TypeOf _gridView2.FocusedColumn.Tag Is Integer Then
+                If TypeOf _gridView2.ActiveEditor Is TextEdit Then
+                    Dim textProperties As RepositoryItemTextEdit = CType(_gridView2.ActiveEditor, TextEdit).Properties
+                    Dim focusedColumn As GridColumn = _gridView2.FocusedColumn
                     textProperties.MaxLength = CInt(GetType(Math).InvokeMember(CallerVerifier.GetString2(-1144208015), BindingFlags.InvokeMethod Or BindingFlags.Public Or BindingFlags.Static, Nothing, Nothing, New Object() {focusedColumn.Tag}))
                 End If
             End If
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub ValidateDateRange(sender As Object, e As EventArgs)
         _isEdited = True
         Try
-            If GetDateEditor.DateTime <> Nothing AndAlso Not (GetDateEditor.DateTime >= DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144153147)) And GetDateEditor.EditValue <= DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144153203))) Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144848049)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
+            If DateEditor.DateTime <> Nothing AndAlso Not (DateEditor.DateTime >= DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144153147)) And DateEditor.EditValue <= DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144153203))) Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144848049)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
         Catch
         End Try
     End Sub
@@ -171,26 +171,26 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             If IsLoading = True Then Exit Sub
             If MinLevel = 1 Then
-                If GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144113078))) Is Nothing Then Exit Sub
-                If GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144113078))) Is DBNull.Value Then Exit Sub
-                If AppHelper.ParseRoundedDecimal(GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144113078))), 8) = 0 Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142782545)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                If _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144113078))) Is Nothing Then Exit Sub
+                If _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144113078))) Is DBNull.Value Then Exit Sub
+                If AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144113078))), 8) = 0 Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142782545)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
             End If
             If MaxLevel = 1 Then
-                If GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144126548))) Is Nothing Then Exit Sub
-                If GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144126548))) Is DBNull.Value Then Exit Sub
-                If GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then Exit Sub
-                Dim itemName As String = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144225659) & GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1144100262))
+                If _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548))) Is Nothing Then Exit Sub
+                If _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548))) Is DBNull.Value Then Exit Sub
+                If _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then Exit Sub
+                Dim itemName As String = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144225659) & _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1144100262))
                 _savedQuantity = 0D
-                If _isLocked = False Then If GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then _savedQuantity = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142716936) & GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))).ToString & CallerVerifier.GetString2(-1144100262))
+                If _isLocked = False Then If _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then _savedQuantity = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142716936) & _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))).ToString & CallerVerifier.GetString2(-1144100262))
                 Dim stockAmount As Decimal = 0D
-                If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp, String.Empty, False, False) Then
-                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) & GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1142773413) & GetPrimaryLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
+                If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) Then
+                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142773346) & _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1142773413) & primaryLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Else
-                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1144100262))
+                    stockAmount = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & _gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))).ToString & CallerVerifier.GetString2(-1144100262))
                 End If
-                Dim quantity As Decimal = AppHelper.ParseRoundedDecimal(GetSecondaryGridView.GetRowCellValue(e.PrevFocusedRowHandle, GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144126548))), 8)
+                Dim quantity As Decimal = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(e.PrevFocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548))), 8)
                 If stockAmount - ((quantity - _savedQuantity) * Multiplier) < 0 Then
-                    If GridHelper.ValidateLookUpEdit(GetPrimaryLookUp, String.Empty, False, False) Then DataAccess.ControlTypeName = TranslationModule.Translate(CallerVerifier.GetString2(-1142782393)) & CallerVerifier.GetString2(-1144118488) & GetPrimaryLookUp.Text Else DataAccess.ControlTypeName = String.Empty
+                    If GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False) Then DataAccess.ControlTypeName = TranslationModule.Translate(CallerVerifier.GetString2(-1142782393)) & CallerVerifier.GetString2(-1144118488) & primaryLookUp.Text Else DataAccess.ControlTypeName = String.Empty
                     DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142716813)), itemName, DataAccess.ControlTypeName, stockAmount, quantity, (stockAmount - ((quantity - _savedQuantity) * Multiplier)).ToString()), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
                 End If
             End If
@@ -205,8 +205,8 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             If IsLoading = True Then Exit Sub
             If ServiceRegistry.GetSlot23() Is Nothing Then Exit Sub
-            If GetSecondaryGridView.IsGroupRow(rowHandle) = False Then
-                ServiceRegistry.GetSlot23().totalAmountText.EditValue = ServiceRegistry.GetSlot23().baseAmountText.EditValue + (Multiplier * GetSecondaryGridView.GetRowCellValue(rowHandle, GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+            If _gridView2.IsGroupRow(rowHandle) = False Then
+                ServiceRegistry.GetSlot23().TotalEdit.EditValue = ServiceRegistry.GetSlot23().BasePriceEdit.EditValue + (Multiplier * _gridView2.GetRowCellValue(rowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch
         End Try
@@ -216,21 +216,21 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             If IsLoading = True Then Exit Sub
             If ServiceRegistry.GetSlot23() Is Nothing Then Exit Sub
-            If GetSecondaryGridView.IsGroupRow(rowHandle) = True Then
-                Dim dataRowHandle As Integer = GetSecondaryGridView.GetDataRowHandleByGroupRowHandle(rowHandle)
-                Dim idColumn As DevExpress.XtraGrid.Columns.GridColumn = GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-                Dim nameColumn As DevExpress.XtraGrid.Columns.GridColumn = GetSecondaryGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144745529))
-                If GetSecondaryGridView.GetRowCellValue(dataRowHandle, idColumn) Is DBNull.Value Then
-                    ServiceRegistry.GetSlot23().selectedGroupLabel.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143014879))
+            If _gridView2.IsGroupRow(rowHandle) = True Then
+                Dim dataRowHandle As Integer = _gridView2.GetDataRowHandleByGroupRowHandle(rowHandle)
+                Dim idColumn As DevExpress.XtraGrid.Columns.GridColumn = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+                Dim nameColumn As DevExpress.XtraGrid.Columns.GridColumn = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144745529))
+                If _gridView2.GetRowCellValue(dataRowHandle, idColumn) Is DBNull.Value Then
+                    ServiceRegistry.GetSlot23().PriceGroup.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143014879))
                     Exit Sub
                 Else
-                    ServiceRegistry.GetSlot23().SelectedRowHandle = dataRowHandle
-                    ServiceRegistry.GetSlot23().SelectedRecordId = GetSecondaryGridView.GetRowCellValue(dataRowHandle, idColumn)
-                    ServiceRegistry.GetSlot23().selectedGroupLabel.Text = GetSecondaryGridView.GetRowCellValue(dataRowHandle, nameColumn)
+                    ServiceRegistry.GetSlot23().PendingCount = dataRowHandle
+                    ServiceRegistry.GetSlot23().GroupId = _gridView2.GetRowCellValue(dataRowHandle, idColumn)
+                    ServiceRegistry.GetSlot23().PriceGroup.Text = _gridView2.GetRowCellValue(dataRowHandle, nameColumn)
                 End If
-                ServiceRegistry.GetSlot23().LoadSelectedRecord()
-                ServiceRegistry.GetSlot23().RefreshDetails()
-                ServiceRegistry.GetSlot23().rpcFatura.SelectedTabPage = ServiceRegistry.GetSlot23().xtpTasitMasraflariSecim
+                ServiceRegistry.GetSlot23().LoadPriceList()
+                ServiceRegistry.GetSlot23().RefreshPriceEdits()
+                ServiceRegistry.GetSlot23().MainTabControl.SelectedTabPage = ServiceRegistry.GetSlot23().PricingTabPage
             Else
                 ServiceRegistry.GetSlot23().ClearSelection()
             End If

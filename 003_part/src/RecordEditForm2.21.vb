@@ -14,31 +14,31 @@ Partial Public NotInheritable Class RecordEditForm2
                 XtraMessageBox.Show(TranslationModule.Translate(" Üzgünüm, Seçilmiş Belge Bulunmamaktadır   "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
                 ' Only an empty value or exactly "GENEL" passes. The comparison is case-sensitive.
-                If GetFirstTextEdit().Text.Length > 0 And GetFirstTextEdit().Text <> "GENEL" Then
+                If FirstTextEdit.Text.Length > 0 And FirstTextEdit.Text <> "GENEL" Then
                     XtraMessageBox.Show(TranslationModule.Translate(" Üzgünüm, Belge İşleminizde Tanımlı Belge Dışında Belge Tanımlıdır   "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Else
-                    If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) = False Then
+                    If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) = False Then
                         XtraMessageBox.Show(TranslationModule.Translate(" Üzgünüm, Ödeme İşleminizde İşlem Tutarı Tekrarlanamaz   "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Else
-                        If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) = False Then
+                        If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) = False Then
                             XtraMessageBox.Show(TranslationModule.Translate("Üzgünüm, Belge Numarası Tanımlı Değil !  "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Else
                             ' The count must be exactly 1. Zero matches and several matches both
                             ' stop here, so the single-row lookup below can rely on one joined
                             ' row. The lookup's EditValue has already passed validation above.
-                            Dim documentCount As Integer = DataAccess2.ExecuteScalarInt("select count(agt.No) from MyKasa as kst inner join AHBSS as agt on agt.BelgeTakip=kst.BelgeTakip where kst.BelgeTakip=" + CInt(GetFirstLookUp().EditValue).ToString() + "")
+                            Dim documentCount As Integer = DataAccess2.ExecuteScalarInt("select count(agt.No) from MyKasa as kst inner join AHBSS as agt on agt.BelgeTakip=kst.BelgeTakip where kst.BelgeTakip=" + CInt(FirstLookUp.EditValue).ToString() + "")
                             If documentCount <> 1 Then
                                 XtraMessageBox.Show(TranslationModule.Translate(" Üzgünüm, Kasa Belge Tanımlarında Birden Fazla Kalemde Belge Tanımı Var ! "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Else
                                 ' A result of 0 is treated as "no receiving document" and ends the
                                 ' save.
-                                Dim targetId As Integer = DataAccess2.ExecuteScalarInt("select Ana.Id_Giden from MyKasa as Kst Cross apply (select agt.Id_Giden from AHBSS as Agt where kst.BelgeTakip=agt.BelgeTakip) as Ana where kst.BelgeTakip=" + CInt(GetFirstLookUp().EditValue).ToString() + "")
+                                Dim targetId As Integer = DataAccess2.ExecuteScalarInt("select Ana.Id_Giden from MyKasa as Kst Cross apply (select agt.Id_Giden from AHBSS as Agt where kst.BelgeTakip=agt.BelgeTakip) as Ana where kst.BelgeTakip=" + CInt(FirstLookUp.EditValue).ToString() + "")
                                 If targetId = 0 Then
                                     XtraMessageBox.Show(TranslationModule.Translate(" Cari Belge Bulunmasına Rağmen Alıcı Belgesi Bulunmamaktadır ! "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                                 Else
                                     ' Values go in by position with no keys, so this order is the
                                     ' contract with OpenListWindow. There are 42 entries: targetId
-                                    ' is index 0 and _recordId is index 2. GetLookUpSelector is
+                                    ' is index 0 and _recordId is index 2. LookUpSelector is
                                     ' added twice, at index 5 and again at index 41. Reordering or
                                     ' removing a line shifts every later index.
                                     Dim values As New List(Of String)
@@ -46,17 +46,17 @@ Partial Public NotInheritable Class RecordEditForm2
                                     ' IIf evaluates both branches, so EditValue is read even when
                                     ' validation fails. A lookup that fails validation contributes
                                     ' an empty string. Plain editors are added as they are.
-                                    values.Add(IIf(GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False), GetSearchLookUp().EditValue, String.Empty))
+                                    values.Add(IIf(GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False), SearchLookUp.EditValue, String.Empty))
                                     values.Add(_recordId.ToString)
-                                    values.Add(GetValueEdit().EditValue)
-                                    values.Add(GetThirteenthTextBox().EditValue)
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUpSelector(), String.Empty, False, False), GetLookUpSelector().EditValue, String.Empty))
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetSecondLookUp2(), String.Empty, False, False), GetSecondLookUp2().EditValue, String.Empty))
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUpEditor(), String.Empty, False, False), GetLookUpEditor().EditValue, String.Empty))
-                                    values.Add(GetEighthTextEdit().EditValue)
-                                    values.Add(GetRateEdit().EditValue)
-                                    values.Add(GetNotesMemo2().EditValue)
-                                    values.Add(GetSecondLookUp().EditValue)
+                                    values.Add(ValueEdit.EditValue)
+                                    values.Add(ThirteenthTextBox.EditValue)
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(LookUpSelector, String.Empty, False, False), LookUpSelector.EditValue, String.Empty))
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(SecondLookUp2, String.Empty, False, False), SecondLookUp2.EditValue, String.Empty))
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(LookUpEditor, String.Empty, False, False), LookUpEditor.EditValue, String.Empty))
+                                    values.Add(EighthTextEdit.EditValue)
+                                    values.Add(RateEdit.EditValue)
+                                    values.Add(NotesMemo2.EditValue)
+                                    values.Add(SecondLookUp.EditValue)
                                     values.Add(IIf(GridHelper.ValidateLookUpEdit(secondaryLookUp, String.Empty, False, False), secondaryLookUp.EditValue, String.Empty))
                                     values.Add(IIf(GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False), primaryLookUp.EditValue, String.Empty))
                                     values.Add(entryText1.EditValue)
@@ -91,14 +91,14 @@ Partial Public NotInheritable Class RecordEditForm2
                                     values.Add(dateField.Text)
                                     values.Add(IIf(GridHelper.ValidateLookUpEdit(quaternaryLookUp, String.Empty, False, False), quaternaryLookUp.EditValue, String.Empty))
                                     values.Add(IIf(GridHelper.ValidateLookUpEdit(tertiaryLookUp, String.Empty, False, False), tertiaryLookUp.EditValue, String.Empty))
-                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUpSelector(), String.Empty, False, False), GetLookUpSelector().EditValue, String.Empty))
+                                    values.Add(IIf(GridHelper.ValidateLookUpEdit(LookUpSelector, String.Empty, False, False), LookUpSelector.EditValue, String.Empty))
 
                                     Dim rowIds As New List(Of String)
                                     ' DataRowCount counts data rows only, so handles 0 to n-1
                                     ' cover every data row and skip group rows. An empty grid
                                     ' gives an empty list.
-                                    For i As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
-                                        rowIds.Add(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns("KasaId")))
+                                    For i As Integer = 0 To _gridView2.DataRowCount - 1
+                                        rowIds.Add(_gridView2.GetRowCellValue(i, _gridView2.Columns("KasaId")))
                                     Next
                                     FormLauncher.OpenListWindow(Me, values, rowIds, _recordId, True)
                                 End If
@@ -162,19 +162,19 @@ Partial Public NotInheritable Class RecordEditForm2
             Else
                 ' Both lookups are checked before the wait form opens, so an early exit does not
                 ' leave a splash open.
-                If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) = False Then
+                If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) = False Then
                     XtraMessageBox.Show(TranslationModule.Translate("Üzgünüm, Belge Numarası Tanımlı Değil !  "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
 
-                If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) = False Then
+                If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) = False Then
                     XtraMessageBox.Show(TranslationModule.Translate("Üzgünüm, Miktar Tanımlı Değil !  "), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                 ' A new tree form is built only when ActivateOwnedForm returns False.
                 If FormLauncher.ActivateOwnedForm(Me, "KasaEkle") = False Then
-                    Dim treeForm As New CheckableTreeForm(CInt(GetSearchLookUp().EditValue), CInt(GetFirstLookUp().EditValue))
+                    Dim treeForm As New CheckableTreeForm(CInt(SearchLookUp.EditValue), CInt(FirstLookUp.EditValue))
                     AddOwnedForm(treeForm)
                     treeForm.Show()
                 End If
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' "And" does not short-circuit, so Convert.ToDecimal runs even when the lookup is
             ' invalid. Empty or non-numeric text throws. The Catch then leaves _isDirty set and
             ' skips recalculation.
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp2(), String.Empty, False, False) And Convert.ToDecimal(GetEighthTextEdit().Text) = 0 Then
+            If GridHelper.ValidateLookUpEdit(SecondLookUp2, String.Empty, False, False) And Convert.ToDecimal(EighthTextEdit.Text) = 0 Then
                 ' RoundEditValue recalculates totals itself, so each branch recalculates exactly
                 ' once.
                 RoundEditValue(Nothing, Nothing)
@@ -221,19 +221,19 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
     Private Sub OpenSelectedCustomer(sender As Object, e As System.EventArgs)
         Try
-            FormLauncher.OpenGridWindow(Me, CInt(GetFirstTextEdit().EditValue), Nothing, String.Empty, Nothing, True, Nothing)
+            FormLauncher.OpenGridWindow(Me, CInt(FirstTextEdit.EditValue), Nothing, String.Empty, Nothing, True, Nothing)
         Catch
         End Try
     End Sub
     Private Sub OpenSelectedProduct(sender As Object, e As System.EventArgs)
 
         Try
-            FormLauncher.OpenGridWindow(Me, CInt(GetSecondTextEdit().EditValue), Nothing, String.Empty, Nothing, True, Nothing)
+            FormLauncher.OpenGridWindow(Me, CInt(SecondTextEdit.EditValue), Nothing, String.Empty, Nothing, True, Nothing)
         Catch
         End Try
     End Sub
     Private Sub EnsureDefaultText(sender As Object, e As System.EventArgs)
-        If GetSecondTextBox2().Text.Trim.Length = 0 Then GetSecondTextBox2().Text = "GENEL"
+        If SecondTextBox2.Text.Trim.Length = 0 Then SecondTextBox2.Text = "GENEL"
     End Sub
     Private Sub OpenDetailForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub RoundEditValue(sender As Object, e As System.EventArgs)
         ' Rounds to two decimals, with halves going away from zero. For example, 12.345 becomes
         ' 12.35 and -2.345 becomes -2.35.
-        GetEighthTextEdit().EditValue = Math.Round(GetFourthTextBox().EditValue, 2, MidpointRounding.AwayFromZero)
+        EighthTextEdit.EditValue = Math.Round(FourthTextBox.EditValue, 2, MidpointRounding.AwayFromZero)
         RecalculateTotals2()
     End Sub
 
@@ -281,12 +281,12 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
 
     Private Sub ForwardKeyDown(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        HandleEditorEvent(Nothing, Nothing)
+        OpenSearchLookUpItem(Nothing, Nothing)
     End Sub
 
 
     Private Sub OpenSearchPicker(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        FormLauncher.OpenLookUpEdit(Me, GetSearchLookUp())
+        FormLauncher.OpenLookUpEdit(Me, SearchLookUp)
     End Sub
 #End Region
 #Region "Diğer Formülasyonlar"
@@ -295,11 +295,11 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
 #Region "Kur Ekleme"
     Private Sub OpenPrimaryControl(sender As Object, e As EventArgs)
-        FormLauncher.OpenLookUpEdit(Me, GetSearchLookUp())
+        FormLauncher.OpenLookUpEdit(Me, SearchLookUp)
     End Sub
 
     Private Sub ForwardKeyDownFromEdit(sender As Object, e As EventArgs)
-        HandleEditorEvent(Nothing, Nothing)
+        OpenSearchLookUpItem(Nothing, Nothing)
     End Sub
 #End Region
 #End Region
@@ -309,10 +309,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
             ' A focused row with no BelgeTakip opens the plain lookup. Otherwise the grid lookup
             ' opens for that tracking id.
-            If GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("BelgeTakip")) Is DBNull.Value Then
+            If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("BelgeTakip")) Is DBNull.Value Then
                 FormLauncher.OpenRepositoryLookUp(Me, _searchLookUpItem, Nothing)
             Else
-                FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns("BelgeTakip"))), _gridControl, String.Empty, Nothing, False, Nothing, GetSecondaryGridView(), _searchLookUpItem, Nothing)
+                FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("BelgeTakip"))), _gridControl, String.Empty, Nothing, False, Nothing, _gridView2, _searchLookUpItem, Nothing)
             End If
         Catch ex As Exception
             ' Shows the error for 10000 ms, which is 10 seconds.
@@ -340,14 +340,14 @@ Partial Public NotInheritable Class RecordEditForm2
                 Exit Sub
             Else
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-                Dim column As GridColumn = GetSecondaryGridView().Columns.ColumnByFieldName("cb")
+                Dim column As GridColumn = _gridView2.Columns.ColumnByFieldName("cb")
                 ' BeginUpdate holds repainting until EndUpdate in Finally, so the grid redraws
                 ' once rather than once per row.
                 _gridControl.BeginUpdate()
-                For i As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
+                For i As Integer = 0 To _gridView2.DataRowCount - 1
                     ' _flag11 is raised before each cell write and is not reset here.
                     _flag11 = True
-                    GetSecondaryGridView().SetRowCellValue(i, column, value)
+                    _gridView2.SetRowCellValue(i, column, value)
                 Next
             End If
         Catch

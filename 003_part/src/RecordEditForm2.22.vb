@@ -9,12 +9,12 @@ Partial Public Class RecordEditForm2
 
     Private Sub OpenRecord(sender As Object, e As EventArgs)
         Try
-            If GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745669))) Is DBNull.Value Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780889)) + GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753))).ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            ElseIf GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745669))) = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780889)) + GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753))).ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144745669))) Is DBNull.Value Then
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780889)) + _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753))).ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ElseIf _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144745669))) = 0 Then
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780889)) + _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753))).ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
-                FormLauncher.OpenGridWindow(Me, CInt(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745669)))), Nothing, String.Empty, Nothing, True, Nothing)
+                FormLauncher.OpenGridWindow(Me, CInt(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144745669)))), Nothing, String.Empty, Nothing, True, Nothing)
             End If
 
         Catch
@@ -23,13 +23,13 @@ Partial Public Class RecordEditForm2
     End Sub
     Private Sub OpenDocument(sender As Object, e As EventArgs)
         Try
-            If GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+            If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780506)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
-                DataAccess.ControlTypeName = (CallerVerifier.GetString2(-1142716098)) + GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327))).ToString + CallerVerifier.GetString2(-1144253922)
+                DataAccess.ControlTypeName = (CallerVerifier.GetString2(-1142716098)) + _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144101327))).ToString + CallerVerifier.GetString2(-1144253922)
                 Dim rf As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                 If rf = 0 Then
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780286)) + GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753))).ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142780286)) + _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753))).ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
                     FormLauncher.OpenGridWindow(Me, rf, Nothing, String.Empty, Nothing, True, Nothing)
                 End If
@@ -40,7 +40,7 @@ Partial Public Class RecordEditForm2
     End Sub
     Private Sub ShowReport(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) = False Then
+            If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142715712)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -118,15 +118,15 @@ Partial Public Class RecordEditForm2
                 Dim colmalzemeID As GridColumn
                 Dim colFiyat As GridColumn
                 Dim colmalzemeadi As GridColumn
-                colmalzemeID = GetSecondaryGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-                colFiyat = GetSecondaryGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
-                colmalzemeadi = GetSecondaryGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+                colmalzemeID = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+                colFiyat = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+                colmalzemeadi = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
                 Dim tutar As Decimal
-                For i = 0 To GetSecondaryGridView().DataRowCount - 1
-                    If Not (GetSecondaryGridView().GetRowCellValue(i, colmalzemeID) Is DBNull.Value) Then
-                        If GetSecondaryGridView().GetRowCellValue(i, colmalzemeID) = RowHandle Then
-                            tutar = Math.Round(GetSecondaryGridView().GetRowCellValue(i, colFiyat) / CDec(iskonto), FormLauncher.RoundingDigits)
-                            GetSecondaryGridView().SetRowCellValue(i, colFiyat, Math.Round(CDbl(tutar) * (CDbl(iskonto) + CDbl(tut2)), FormLauncher.RoundingDigits))
+                For i = 0 To _gridView2.DataRowCount - 1
+                    If Not (_gridView2.GetRowCellValue(i, colmalzemeID) Is DBNull.Value) Then
+                        If _gridView2.GetRowCellValue(i, colmalzemeID) = RowHandle Then
+                            tutar = Math.Round(_gridView2.GetRowCellValue(i, colFiyat) / CDec(iskonto), FormLauncher.RoundingDigits)
+                            _gridView2.SetRowCellValue(i, colFiyat, Math.Round(CDbl(tutar) * (CDbl(iskonto) + CDbl(tut2)), FormLauncher.RoundingDigits))
                         End If
                     End If
                 Next
@@ -175,17 +175,17 @@ Partial Public Class RecordEditForm2
 
                 _hasChanges = True
 
-                For i = 0 To GetSecondaryGridView().DataRowCount - 1
-                    drc = GetSecondaryGridView().GetDataRow(i)
+                For i = 0 To _gridView2.DataRowCount - 1
+                    drc = _gridView2.GetDataRow(i)
 
-                    If Not (GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value) Then
-                        If GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))) = RowHandle Then
+                    If Not (_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value) Then
+                        If _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))) = RowHandle Then
                             If clearAssignment = True Then
-                                GetSecondaryGridView().SetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837)), DBNull.Value)
+                                _gridView2.SetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837)), DBNull.Value)
                             End If
 
 
-                            GetSecondaryGridView().SetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)), Math.Round(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548))) * AppHelper.ParseRoundedDecimal(tut2, 8), FormLauncher.RoundingDigits))
+                            _gridView2.SetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)), Math.Round(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144126548))) * AppHelper.ParseRoundedDecimal(tut2, 8), FormLauncher.RoundingDigits))
                         End If
                     End If
                 Next
@@ -193,7 +193,7 @@ Partial Public Class RecordEditForm2
                 If clearAssignment = False Then
                     _selectedIds.Add(RowHandle)
                     _amounts.Add(tut2)
-                    RefreshAmountList()
+                    UpdateGrouping()
                 End If
 
                 dtt.Dispose()
@@ -205,13 +205,13 @@ Partial Public Class RecordEditForm2
         Catch
             IsApplied = False
         Finally
-            RefreshGroupSelection(GetSecondaryGridView().FocusedRowHandle)
+            RefreshGroupSelection(_gridView2.FocusedRowHandle)
         End Try
     End Sub
     Private Sub RenumberRows(markAdded As Boolean)
         Try
-            For i = 0 To GetSecondaryGridView().DataRowCount - 1
-                GetSecondaryGridView().SetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)), GetRowKey(i))
+            For i = 0 To _gridView2.DataRowCount - 1
+                _gridView2.SetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144745529)), GetRowKey(i))
                 If markAdded = True Then
                     _currentRow.SetAdded()
                 End If
@@ -224,7 +224,7 @@ Partial Public Class RecordEditForm2
     Private Function GetRowKey(rowIndex As Integer) As String
         Dim a1 As String
         Try
-            _currentRow = GetSecondaryGridView().GetDataRow(rowIndex)
+            _currentRow = _gridView2.GetDataRow(rowIndex)
             If _currentRow(CallerVerifier.GetString2(-1144506837)) Is DBNull.Value Then
                 a1 = String.Empty
             Else
@@ -266,20 +266,20 @@ Partial Public Class RecordEditForm2
         End Try
     End Sub
     Private Sub GroupByColumn(sender As Object, e As EventArgs)
-        GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).GroupIndex = 0
-        GetSecondaryGridView().ExpandAllGroups()
+        _gridView2.Columns(CallerVerifier.GetString2(-1144745529)).GroupIndex = 0
+        _gridView2.ExpandAllGroups()
 
     End Sub
 
     Private Sub UngroupColumn(sender As Object, e As EventArgs)
-        GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).GroupIndex = -1
-        GetSecondaryGridView().CollapseAllGroups()
+        _gridView2.Columns(CallerVerifier.GetString2(-1144745529)).GroupIndex = -1
+        _gridView2.CollapseAllGroups()
     End Sub
     Private Sub ExpandGroups(sender As Object, e As EventArgs)
-        GetSecondaryGridView().ExpandAllGroups()
+        _gridView2.ExpandAllGroups()
     End Sub
     Private Sub CollapseGroups(sender As Object, e As EventArgs)
-        GetSecondaryGridView().CollapseAllGroups()
+        _gridView2.CollapseAllGroups()
     End Sub
     Private Sub OnReportClick(sender As Object, e As ItemClickEventArgs)
         ShowReport(Nothing, Nothing)
@@ -291,18 +291,18 @@ Partial Public Class RecordEditForm2
         UngroupColumn(Nothing, Nothing)
     End Sub
     Private Sub OnExpandClick(sender As Object, e As ItemClickEventArgs)
-        GetSecondaryGridView().ExpandAllGroups()
+        _gridView2.ExpandAllGroups()
     End Sub
     Private Sub OnCollapseClick(sender As Object, e As ItemClickEventArgs)
-        GetSecondaryGridView().CollapseAllGroups()
+        _gridView2.CollapseAllGroups()
     End Sub
 
 
     Private Sub OpenEditor(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) = True Then
+            If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) = True Then
                 If FormLauncher.ActivateOwnedForm(Me, (CallerVerifier.GetString2(-1144289031))) = False Then
-                    Dim CtlX As New ConfigurationForm3(False, 0, CallerVerifier.GetString2(-1144101327), CInt(GetFirstLookUp().EditValue), Nothing, Nothing, String.Empty)
+                    Dim CtlX As New ConfigurationForm3(False, 0, CallerVerifier.GetString2(-1144101327), CInt(FirstLookUp.EditValue), Nothing, Nothing, String.Empty)
                     Me.AddOwnedForm(CtlX)
                     CtlX.Show()
                 End If
@@ -320,13 +320,13 @@ Partial Public Class RecordEditForm2
         Try
             Dim drs As New List(Of Integer)
 
-            If GetSecondaryGridView().IsGroupRow(GetSecondaryGridView().FocusedRowHandle) Then
+            If _gridView2.IsGroupRow(_gridView2.FocusedRowHandle) Then
 
-                GridHelper.CollectLeafRowHandles(GetSecondaryGridView(), GetSecondaryGridView().FocusedRowHandle, drs, True)
+                GridHelper.CollectLeafRowHandles(_gridView2, _gridView2.FocusedRowHandle, drs, True)
 
-                GetSecondaryGridView().ClearSelection()
+                _gridView2.ClearSelection()
                 For i = 0 To drs.Count - 1
-                    GetSecondaryGridView().SelectRow(drs(i))
+                    _gridView2.SelectRow(drs(i))
                 Next
                 DeleteSelectedRows(Nothing, Nothing)
             Else
@@ -368,15 +368,15 @@ Partial Public Class RecordEditForm2
         Try
             FormLauncher.ShowWaitForm(Me)
             ServiceRegistry.GetSlot11().GetGroupLookUp().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142079879))
-            ServiceRegistry.GetSlot11().GetSourceLookUp().EditValue = GetSearchLookUp().EditValue
+            ServiceRegistry.GetSlot11().GetSourceLookUp().EditValue = SearchLookUp.EditValue
         Catch
 
         End Try
     End Sub
     Private Sub ToggleViewer(sender As Object, e As ItemClickEventArgs)
-        If GetToolbarCheckItem().Checked Then
+        If ToolbarCheckItem.Checked Then
             AppHost.AppHost.GetViewerForm().Show(Me)
-            RefreshGroupSelection(GetSecondaryGridView().FocusedRowHandle)
+            RefreshGroupSelection(_gridView2.FocusedRowHandle)
 
         Else
             ServiceRegistry.GetSlot23().Close()

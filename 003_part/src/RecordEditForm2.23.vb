@@ -14,11 +14,11 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub GuardAllocatedCellEdit(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         Try
             Dim gcol As GridColumn = Nothing
-            gcol = secondaryGridView.Columns.ColumnByFieldName("Telefon")
+            gcol = _gridView2.Columns.ColumnByFieldName("Telefon")
 
             ' The DBNull test comes first so an empty cell is never compared with zero.
-            If Not secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, gcol) Is DBNull.Value Then
-                If secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, gcol) > 0 Then
+            If Not _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, gcol) Is DBNull.Value Then
+                If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, gcol) > 0 Then
                     e.Cancel = True
                 End If
 
@@ -31,16 +31,16 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub ToggleColumnVisibility(sender As Object, e As EventArgs)
         ' A CheckState converts to Boolean as nonzero equals True, so both Checked and
         ' Indeterminate show the column and only Unchecked hides it.
-        secondaryGridView.Columns("Spalte_Übersetzungskontrolle_UA").Visible = firstCheckBox.CheckState
+        _gridView2.Columns("Spalte_Übersetzungskontrolle_UA").Visible = firstCheckBox.CheckState
     End Sub
 
     Private Sub ToggleCustomizationForm(sender As Object, e As EventArgs)
         If secondCheckBox.Checked Then
-            secondaryGridView.ShowCustomization()
+            _gridView2.ShowCustomization()
 
             ' The customization form is only created by ShowCustomization, so it can be styled
             ' only after that call.
-            With secondaryGridView.CustomizationForm
+            With _gridView2.CustomizationForm
                 .Text = Translate("Auftragseigenschaften")
                 .Opacity = 0.9
                 .FormBorderStyle = FormBorderStyle.FixedDialog
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
 
         Else
-            secondaryGridView.HideCustomization()
+            _gridView2.HideCustomization()
 
         End If
     End Sub
@@ -119,15 +119,15 @@ Partial Public NotInheritable Class RecordEditForm2
                 GridHelper.ShowTimedAlert(Translate("Bitte geben Sie den Summenbetrag ein."), 10000)
                 Exit Sub
             End If
-            gridControl.BeginUpdate()
+            _grid1.BeginUpdate()
             Dim ia As Integer
             Dim ra As Decimal
-            For ia = 0 To secondaryGridView.DataRowCount - 1
-                If secondaryGridView.IsGroupRow(ia) = False Then
+            For ia = 0 To _gridView2.DataRowCount - 1
+                If _gridView2.IsGroupRow(ia) = False Then
                     ' Every row is focused in turn, so the focus ends on the last data row.
-                    secondaryGridView.FocusedRowHandle = ia
-                    ra = bemessungswert * AppHelper.ParseRoundedDecimal(secondaryGridView.GetRowCellValue(ia, secondaryGridView.Columns("Menge")), 8) / AppHelper.ParseDecimalWithSeparators(CStr(sixthTextBox.EditValue))
-                    secondaryGridView.SetRowCellValue(ia, secondaryGridView.Columns("Aufschlag"), ra)
+                    _gridView2.FocusedRowHandle = ia
+                    ra = bemessungswert * AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(ia, _gridView2.Columns("Menge")), 8) / AppHelper.ParseDecimalWithSeparators(CStr(sixthTextBox.EditValue))
+                    _gridView2.SetRowCellValue(ia, _gridView2.Columns("Aufschlag"), ra)
                 End If
             Next
 
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Finally
             ' EndUpdate sits in Finally so the grid repaints even when a row throws.
-            gridControl.EndUpdate()
+            _grid1.EndUpdate()
         End Try
     End Sub
 
@@ -221,8 +221,8 @@ Partial Public NotInheritable Class RecordEditForm2
             ' "abc{123{" gives start 3, end 7 and Substring(4, 3) = "123". With fewer than two "{"
             ' the length is negative, and non-numeric text fails CInt. Either way the error is
             ' swallowed and nothing opens.
-            If secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Spalte_Übersetzung")) Is DBNull.Value = False Then
-                DataAccess.ControlTypeName = CStr(secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Spalte_Übersetzung")))
+            If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Spalte_Übersetzung")) Is DBNull.Value = False Then
+                DataAccess.ControlTypeName = CStr(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Spalte_Übersetzung")))
 
                 Dim start As Integer = DataAccess.ControlTypeName.IndexOf("{")
                 Dim ende As Integer = DataAccess.ControlTypeName.LastIndexOf("{")
@@ -238,8 +238,8 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             ' The "Telefon" cell of the focused row is used as the id to search for. An empty cell
             ' opens nothing.
-            If secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Telefon")) Is DBNull.Value = False Then
-                FormLauncher.OpenGridSearch(Me, CInt(secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Telefon"))), gridControl, String.Empty, Nothing, False, Nothing, secondaryGridView, Nothing, Nothing)
+            If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Telefon")) Is DBNull.Value = False Then
+                FormLauncher.OpenGridSearch(Me, CInt(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns("Telefon"))), _grid1, String.Empty, Nothing, False, Nothing, _gridView2, Nothing, Nothing)
             End If
         Catch ex As Exception
 
@@ -339,8 +339,8 @@ Partial Public NotInheritable Class RecordEditForm2
 
             ' One "Sendung" value is added per data row. A DBNull cell makes CStr throw, and then
             ' the list window never opens and the form stays open.
-            For i = 0 To secondaryGridView.DataRowCount - 1
-                fieldNames.Add(CStr(secondaryGridView.GetRowCellValue(i, secondaryGridView.Columns("Sendung"))))
+            For i = 0 To _gridView2.DataRowCount - 1
+                fieldNames.Add(CStr(_gridView2.GetRowCellValue(i, _gridView2.Columns("Sendung"))))
             Next
 
             ' The list window has no owner, so it outlives this form. The Close that follows still

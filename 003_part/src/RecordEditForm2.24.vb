@@ -25,7 +25,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143023683)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-                If ExportHelper.ProcessEntryCode(gridControl, secondaryGridView, entryText24.Text, Me.CategoryLabel, GetFormCode(), False, True, False, 0, 0, 0, 3, True, CallerVerifier.GetString2(-1144315611), dateEditor.DateTime, 0, 0, 0, 0, _flag15, _number11, _entryResult, 0, String.Empty, Me._byteValue3, 0, 0) Then
+                If ExportHelper.AddItemByCode(_grid1, _gridView2, entryText24.Text, Me.CategoryLabel, GetAmountModeKey(), False, True, False, 0, 0, 0, 3, True, CallerVerifier.GetString2(-1144315611), dateEditor.DateTime, 0, 0, 0, 0, _flag15, _number11, _entryResult, 0, String.Empty, Me._byteValue3, 0, 0) Then
                     ' Lines are posted straight away only under this filter. The row is loaded
                     ' first, then handled by the locked or unlocked path. A Multiplier of 0 skips
                     ' that step.
@@ -34,10 +34,10 @@ Partial Public NotInheritable Class RecordEditForm2
                         If Me.Multiplier <> 0 Then
                             If _isLocked = True Then
 
-                                ProcessLockedRow(-1)
+                                OpenItemSelection(-1)
                             Else
 
-                                AssignAccountCodes()
+                                OpenRelatedRecord()
 
                             End If
 
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class RecordEditForm2
         ' The menu item and the button share this guard. Opening is refused while the record is
         ' locked.
         If _isLocked = False Then
-            Call OpenEntry()
+            Call OpenAllocationForm()
         Else
             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142776900)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
     Private Sub OnOpenItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         If _isLocked = False Then
-            Call OpenEntry()
+            Call OpenAllocationForm()
         Else
             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142776900)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -82,10 +82,10 @@ Partial Public NotInheritable Class RecordEditForm2
         ' Runs LoadRowDetails before the locked or unlocked path, matching the Enter-key flow.
         Call LoadRowDetails(-1)
         If _isLocked = True Then
-            ProcessLockedRow(-1)
+            OpenItemSelection(-1)
         Else
 
-            AssignAccountCodes()
+            OpenRelatedRecord()
 
         End If
 
@@ -93,10 +93,10 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub OnSaveItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Call LoadRowDetails(-1)
         If _isLocked = True Then
-            ProcessLockedRow(-1)
+            OpenItemSelection(-1)
         Else
 
-            AssignAccountCodes()
+            OpenRelatedRecord()
 
         End If
 
@@ -179,26 +179,26 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' </summary>
     Public Sub AddRowValues(itemId As Integer, Optional firstAmount As Decimal = -1D, Optional secondAmount As Decimal = -1D)
         Try
-            secondaryGridView.CloseEditor()
-            secondaryGridView.UpdateCurrentRow()
-            secondaryGridView.AddNewRow()
+            _gridView2.CloseEditor()
+            _gridView2.UpdateCurrentRow()
+            _gridView2.AddNewRow()
 
-            secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144315611))
-            secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144315611)), itemId)
+            _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1144315611))
+            _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144315611)), itemId)
             If firstAmount <> -1 Then
-                secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144126548))
-                secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144126548)), firstAmount)
+                _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1144126548))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144126548)), firstAmount)
             End If
             If secondAmount <> -1 Then
-                secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144212110))
-                secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144212110)), secondAmount)
+                _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1144212110))
+                _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144212110)), secondAmount)
             End If
-            secondaryGridView.CloseEditor()
-            secondaryGridView.UpdateCurrentRow()
-            secondaryGridView.ClearSelection()
-            Me.secondaryGridView.SelectRow(secondaryGridView.FocusedRowHandle)
+            _gridView2.CloseEditor()
+            _gridView2.UpdateCurrentRow()
+            _gridView2.ClearSelection()
+            Me._gridView2.SelectRow(_gridView2.FocusedRowHandle)
 
-            gridControl.Select()
+            _grid1.Select()
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1142714510) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -220,27 +220,27 @@ Partial Public NotInheritable Class RecordEditForm2
             ' A handle of -1 or less means "use the focused row". The editor is committed first so
             ' the cell read below holds the value just typed.
             If rowHandle <= -1 Then
-                Me.secondaryGridView.CloseEditor()
-                secondaryGridView.UpdateCurrentRow()
-                rowHandle = secondaryGridView.FocusedRowHandle
+                Me._gridView2.CloseEditor()
+                _gridView2.UpdateCurrentRow()
+                rowHandle = _gridView2.FocusedRowHandle
                 ' A negative focused handle leaves row as Nothing. The pending new row is then
                 ' cancelled instead of a DataRow being deleted.
-                If rowHandle >= 0 Then row = secondaryGridView.GetDataRow(rowHandle)
+                If rowHandle >= 0 Then row = _gridView2.GetDataRow(rowHandle)
             Else
-                row = Me.secondaryGridView.GetDataRow(rowHandle)
+                row = Me._gridView2.GetDataRow(rowHandle)
             End If
 
-            If AppHelper.IsNullOrEmptyValue(secondaryGridView.GetRowCellValue(rowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144315611)))) = True Then
+            If AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(rowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144315611)))) = True Then
 
             Else
                 Dim pickerForm As ItemPickerForm4
                 ' The item code is read before the row is removed, and the picker is opened with
                 ' that code.
-                Dim itemCode As Integer = secondaryGridView.GetRowCellValue(rowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144315611)))
+                Dim itemCode As Integer = _gridView2.GetRowCellValue(rowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144315611)))
                 If _flag15 = True Then
                     pickerForm = New ItemPickerForm4(itemCode)
                     If row Is Nothing Then
-                        Me.secondaryGridView.CancelUpdateCurrentRow()
+                        Me._gridView2.CancelUpdateCurrentRow()
                     Else
                         row.Delete()
                     End If
@@ -270,27 +270,27 @@ Partial Public NotInheritable Class RecordEditForm2
             ' added.
             For Each r As DataRow In dt.Rows
                 Try
-                    secondaryGridView.CloseEditor()
-                    secondaryGridView.UpdateCurrentRow()
-                    secondaryGridView.AddNewRow()
+                    _gridView2.CloseEditor()
+                    _gridView2.UpdateCurrentRow()
+                    _gridView2.AddNewRow()
 
-                    secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144315611))
-                    secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144315611)), r(CallerVerifier.GetString2(-1144212385)))
+                    _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1144315611))
+                    _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144315611)), r(CallerVerifier.GetString2(-1144212385)))
 
-                    secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144126548))
-                    secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144126548)), r(CallerVerifier.GetString2(-1144234618)))
+                    _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1144126548))
+                    _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144126548)), r(CallerVerifier.GetString2(-1144234618)))
 
-                    secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1143016827))
-                    secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1143016827)), r(CallerVerifier.GetString2(-1144310788)))
+                    _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1143016827))
+                    _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1143016827)), r(CallerVerifier.GetString2(-1144310788)))
 
-                    secondaryGridView.FocusedColumn = secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144397672))
-                    secondaryGridView.SetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns.Item(CallerVerifier.GetString2(-1144397672)), r(CallerVerifier.GetString2(-1144310804)))
+                    _gridView2.FocusedColumn = _gridView2.Columns.Item(CallerVerifier.GetString2(-1144397672))
+                    _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns.Item(CallerVerifier.GetString2(-1144397672)), r(CallerVerifier.GetString2(-1144310804)))
 
 
-                    secondaryGridView.ClearSelection()
-                    Me.secondaryGridView.SelectRow(secondaryGridView.FocusedRowHandle)
+                    _gridView2.ClearSelection()
+                    Me._gridView2.SelectRow(_gridView2.FocusedRowHandle)
 
-                    gridControl.Select()
+                    _grid1.Select()
 
 
                 Catch ex As Exception
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class RecordEditForm2
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143023552) + ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
-            RefreshGroupSelection(secondaryGridView.FocusedRowHandle)
+            RefreshGroupSelection(_gridView2.FocusedRowHandle)
 
         End Try
     End Sub

@@ -28,10 +28,10 @@ Partial Public NotInheritable Class RecordEditForm2
             ' runs.
             Try
                 values = line.Split(t)
-                GetDateEditor().Text = values(0)
-                GetTimeEditor().Text = values(2)
-                GetSeventhTextBox().Text = values(4)
-                GetSecondTextBox2().Text = values(6)
+                DateEditor.Text = values(0)
+                TimeEditor.Text = values(2)
+                SeventhTextBox.Text = values(4)
+                SecondTextBox2.Text = values(6)
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142725169)), 10000)
             End Try
@@ -52,37 +52,37 @@ Partial Public NotInheritable Class RecordEditForm2
 
                         ' Commits any pending edit so the previous row keeps its values before a
                         ' new row is added.
-                        GetSecondaryGridView().CloseEditor()
-                        GetSecondaryGridView().UpdateCurrentRow()
+                        _gridView2.CloseEditor()
+                        _gridView2.UpdateCurrentRow()
                         ' AddNewRow focuses the new row, so every FocusedRowHandle below points at
                         ' it. A data row needs at least 13 fields, because the even indexes 0 to
                         ' 12 are read.
-                        GetSecondaryGridView().AddNewRow()
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)), count)
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)), values(2))
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)), values(4))
+                        _gridView2.AddNewRow()
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144315611))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)), count)
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144123753))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123753)), values(2))
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144126548))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144126548)), values(4))
 
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), values(6))
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)), values(8))
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144212035))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), values(6))
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144125052))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144125052)), values(8))
 
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)), values(10))
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144123361))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123361)), values(10))
 
-                        GetSecondaryGridView().FocusedColumn = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118))
-                        GetSecondaryGridView().SetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)), values(12))
+                        _gridView2.FocusedColumn = _gridView2.Columns(CallerVerifier.GetString2(-1144123118))
+                        _gridView2.SetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123118)), values(12))
 
                         ' Posts the new row before the next file line is read.
-                        GetSecondaryGridView().CloseEditor()
-                        GetSecondaryGridView().UpdateCurrentRow()
+                        _gridView2.CloseEditor()
+                        _gridView2.UpdateCurrentRow()
 
                         ' Leaves only the imported row selected and moves focus to the grid.
-                        GetSecondaryGridView().ClearSelection()
-                        GetSecondaryGridView().SelectRow(GetSecondaryGridView().FocusedRowHandle)
+                        _gridView2.ClearSelection()
+                        _gridView2.SelectRow(_gridView2.FocusedRowHandle)
                         _gridControl.Select()
 
                     End If
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
 
 
-            Dim FRM As TextEntryForm = New TextEntryForm(TranslationModule.Translate(CallerVerifier.GetString2(-1144293231)), GetNotesMemo2(), 1, String.Empty, Nothing, Nothing)
+            Dim FRM As TextEntryForm = New TextEntryForm(TranslationModule.Translate(CallerVerifier.GetString2(-1144293231)), NotesMemo2, 1, String.Empty, Nothing, Nothing)
             AddOwnedForm(FRM)
             FRM.Show()
         Catch ex As Exception
@@ -132,9 +132,9 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
             ' Needs a value in the key column and a data row, not a group row.
-            If Not AppHelper.IsNullOrEmptyValue(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))) And Not GetSecondaryGridView().IsGroupRow(GetSecondaryGridView().FocusedRowHandle) Then
-                Dim LOAI As String = AppHelper.ToStringOrEmpty(GetSecondaryGridView().GetRowCellValue(GetSecondaryGridView().FocusedRowHandle, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118))))
-                Dim FRM As TextEntryForm = New TextEntryForm(TranslationModule.Translate(CallerVerifier.GetString2(-1144293231)), Nothing, 1, LOAI, GetSecondaryGridView(), GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)))
+            If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) And Not _gridView2.IsGroupRow(_gridView2.FocusedRowHandle) Then
+                Dim LOAI As String = AppHelper.ToStringOrEmpty(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144123118))))
+                Dim FRM As TextEntryForm = New TextEntryForm(TranslationModule.Translate(CallerVerifier.GetString2(-1144293231)), Nothing, 1, LOAI, _gridView2, _gridView2.Columns(CallerVerifier.GetString2(-1144123118)))
                 AddOwnedForm(FRM)
                 FRM.Show()
             Else
@@ -161,15 +161,15 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub SetupLookUpPopup(sender As Object, e As EventArgs)
 
         Try
-            GetSearchLookUp().Properties.PopulateViewColumns()
+            SearchLookUp.Properties.PopulateViewColumns()
             ' PopulateViewColumns rebuilds the columns, so the hidden ones are hidden again on
             ' every call.
-            GetSearchLookUp().Properties.View.Columns(0).Visible = False
-            GetSearchLookUp().Properties.View.Columns(CallerVerifier.GetString2(-1144224148)).Visible = False
+            SearchLookUp.Properties.View.Columns(0).Visible = False
+            SearchLookUp.Properties.View.Columns(CallerVerifier.GetString2(-1144224148)).Visible = False
 
-            GetSearchLookUp().Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
-            GetSearchLookUp().Properties.View.BestFitColumns()
-            GetSearchLookUp().ShowPopup()
+            SearchLookUp.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+            SearchLookUp.Properties.View.BestFitColumns()
+            SearchLookUp.ShowPopup()
         Catch ex As Exception
 
         End Try
@@ -180,11 +180,11 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub OpenSelectedRecord(sender As Object, e As EventArgs)
         Try
             ' A valid selection opens the grid for that id. Otherwise the lookup editor opens.
-            If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) Then
 
-                FormLauncher.OpenLookUpEditGrid(Me, CInt(GetSearchLookUp().EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, GetSearchLookUp(), CallerVerifier.GetString2(-1144101327))
+                FormLauncher.OpenLookUpEditGrid(Me, CInt(SearchLookUp.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, SearchLookUp, CallerVerifier.GetString2(-1144101327))
             Else
-                FormLauncher.OpenLookUpEdit(Me, GetSearchLookUp())
+                FormLauncher.OpenLookUpEdit(Me, SearchLookUp)
             End If
         Catch ex As Exception
 
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
             ' Stays disabled until the Finally block, so a second click cannot open another editor
             ' meanwhile.
-            GetContinueButton().Enabled = False
+            ContinueButton.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             ' An already open editor is activated instead. The Finally block still re-enables the
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            GetContinueButton().Enabled = True
+            ContinueButton.Enabled = True
             SplashScreenManager.CloseForm(False)
         End Try
 

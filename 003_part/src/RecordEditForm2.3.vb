@@ -53,7 +53,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 Dim answer As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = vbYes Then
                     ' If validation fails, closing is cancelled and nothing is saved.
-                    If ValidateEntries() = False Then
+                    If ValidateInput() = False Then
                         e.Cancel = True
                         Exit Sub
                     End If
@@ -65,9 +65,9 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
 
             If Multiplier <> 0 Then
-                ' VB's And does not short-circuit, so ValidateTotals runs even when ConfirmClose
+                ' VB's And does not short-circuit, so CheckLinkedDocuments runs even when CheckLinkedRecords
                 ' returns False. Both must be True for the close to go ahead.
-                If ConfirmClose() And ValidateTotals(False) = True Then
+                If CheckLinkedRecords() And CheckLinkedDocuments(False) = True Then
                 Else
                     e.Cancel = True
                     Exit Sub
@@ -179,20 +179,20 @@ Partial Public NotInheritable Class RecordEditForm2
             names = String.Empty
 
             If Me._isLocked Then
-                For i = 0 To Me.GetSecondaryGridView.DataRowCount - 1
+                For i = 0 To Me._gridView2.DataRowCount - 1
                     ' Rows with an empty value in this column are skipped; for the rest it is read
                     ' into an Integer.
-                    If Not AppHelper.IsNullOrEmptyValue(Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
-                        Dim prj As Integer = Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144315611)))
-                        Dim tdr As Integer = CInt(Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144101327))))
-                        Dim CurrentValue As Decimal = Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144126548)))
+                    If Not AppHelper.IsNullOrEmptyValue(Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) Then
+                        Dim prj As Integer = Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144315611)))
+                        Dim tdr As Integer = CInt(Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144101327))))
+                        Dim CurrentValue As Decimal = Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144126548)))
 
                         Dim gg As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144315160) + prj.ToString + CallerVerifier.GetString2(-1144100262))
                         ' The allocation total is compared only when the scalar query returns more
                         ' than zero for this value.
                         If gg > 0 Then
                             If CurrentValue <> SumAllocated(tdr) Then
-                                names &= Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144123753))) & CallerVerifier.GetString2(-1144108132)
+                                names &= Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144123753))) & CallerVerifier.GetString2(-1144108132)
                             End If
                         End If
 
@@ -250,9 +250,9 @@ Partial Public NotInheritable Class RecordEditForm2
             If Me._hasChanges Then Return True
 
             Dim i As Integer
-            For i = 0 To Me.GetSecondaryGridView.DataRowCount - 1
+            For i = 0 To Me._gridView2.DataRowCount - 1
                 ' As a side effect this leaves _currentRow pointing at the last row examined.
-                Me._currentRow = Me.GetSecondaryGridView.GetDataRow(i)
+                Me._currentRow = Me._gridView2.GetDataRow(i)
                 If Me._currentRow.RowState = DataRowState.Unchanged Then Continue For
                 Return True
             Next
@@ -275,14 +275,14 @@ Partial Public NotInheritable Class RecordEditForm2
             Me._pendingNotes.Clear()
 
             If DataAccess.IsDirty Then
-                Me._selectQuery = CallerVerifier.GetString2(-1142751005)
+                Me._stringValue8 = CallerVerifier.GetString2(-1142751005)
             Else
-                Me._selectQuery = CallerVerifier.GetString2(-1142750490)
+                Me._stringValue8 = CallerVerifier.GetString2(-1142750490)
             End If
-            Me._filterClause = CallerVerifier.GetString2(-1143957999) + Me._recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            Me._stringValue9 = DataAccess.JoinNonEmpty(Me._selectQuery, Me._filterClause, CallerVerifier.GetString2(-1144101327))
+            Me._stringValue10 = CallerVerifier.GetString2(-1143957999) + Me._recordId.ToString + CallerVerifier.GetString2(-1144100262)
+            Me._stringValue9 = DataAccess.JoinNonEmpty(Me._stringValue8, Me._stringValue10, CallerVerifier.GetString2(-1144101327))
 
-            Me.GetGridControl.DataSource = DataAccess2.FillDataTable(Me._stringValue9, CallerVerifier.GetString2(-1144099859))
+            Me._grid1.DataSource = DataAccess2.FillDataTable(Me._stringValue9, CallerVerifier.GetString2(-1144099859))
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142750439) & ex.Message.ToString, 10000)
@@ -298,10 +298,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
             Dim i As Integer
-            For i = 0 To Me.GetSecondaryGridView.DataRowCount - 1
+            For i = 0 To Me._gridView2.DataRowCount - 1
                 ' DBNull is tested first because a late-bound "> 0" on DBNull throws.
-                If Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then
-                ElseIf Me.GetSecondaryGridView.GetRowCellValue(i, Me.GetSecondaryGridView.Columns(CallerVerifier.GetString2(-1144506837))) > 0 Then
+                If Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then
+                ElseIf Me._gridView2.GetRowCellValue(i, Me._gridView2.Columns(CallerVerifier.GetString2(-1144506837))) > 0 Then
                     ' Returns on the first positive value. Empty grid or error gives False.
                     Return True
                 End If

@@ -57,7 +57,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 GridHelper.BindSearchLookUpFromQuery(_searchLookUpItem, _searchLookUpItem.View, _searchLookUpItem.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
 
                 _gridControl.RepositoryItems.Add(_searchLookUpItem)
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)).ColumnEdit = _searchLookUpItem
+                _gridView2.Columns(CallerVerifier.GetString2(-1144315611)).ColumnEdit = _searchLookUpItem
 
                 _searchLookUpItem.View.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397)))
                 _searchLookUpItem.View.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517827), CallerVerifier.GetString2(-1144033397)))
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 GridHelper.BindRepositoryLookUpFromFile(_categoryLookupEditor, _categoryLookupEditor.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246483), String.Empty, False, 14)
 
                 _gridControl.RepositoryItems.Add(_categoryLookupEditor)
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _categoryLookupEditor
+                _gridView2.Columns(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _categoryLookupEditor
                 _textItemPrimary = GridHelper.CreatePrecisionTextEdit(FormLauncher.UnitPrecision, FormLauncher.UnitPrecision)
                 _gridControl.RepositoryItems.Add(_textItemPrimary)
 
@@ -109,60 +109,60 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 _textItemFlag = GridHelper.CreatePrecisionTextEdit(2, 2)
                 _gridControl.RepositoryItems.Add(_textItemFlag)
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)).ColumnEdit = _textItemFlag
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144122903)).ColumnEdit = _textItemAmount
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).ColumnEdit = _textItemFlag
+                _gridView2.Columns(CallerVerifier.GetString2(-1144123361)).ColumnEdit = _textItemFlag
+                _gridView2.Columns(CallerVerifier.GetString2(-1144122903)).ColumnEdit = _textItemAmount
+                _gridView2.Columns(CallerVerifier.GetString2(-1144229648)).ColumnEdit = _textItemFlag
 
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362181)).ColumnEdit = _textItemFlag
+                _gridView2.Columns(CallerVerifier.GetString2(-1143362181)).ColumnEdit = _textItemFlag
 
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362161)).ColumnEdit = _textItemFlag
-                GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362093)).ColumnEdit = _textItemFlag
+                _gridView2.Columns(CallerVerifier.GetString2(-1143362161)).ColumnEdit = _textItemFlag
+                _gridView2.Columns(CallerVerifier.GetString2(-1143362093)).ColumnEdit = _textItemFlag
 
                 If FormLauncher.IsPosted Then
 
                     _gridControl.RepositoryItems.Add(_amountCalcEditor)
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _amountCalcEditor
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _amountCalcEditor
 
                 Else
 
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _textItemPrimary
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144126548)).ColumnEdit = _textItemPrimary
 
                 End If
 
                 If FormLauncher.IsApproved Then
 
                     _gridControl.RepositoryItems.Add(_amountCalcEditor)
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _amountCalcEditor
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _amountCalcEditor
 
                     _gridControl.RepositoryItems.Add(_amountCalcEditor)
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _amountCalcEditor
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _amountCalcEditor
 
                 Else
 
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _textItemSecondary
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _textItemSecondary
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144212035)).ColumnEdit = _textItemSecondary
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144212110)).ColumnEdit = _textItemSecondary
 
                 End If
 
                 If FormLauncher.IsCancelled Then
 
                     _gridControl.RepositoryItems.Add(_amountCalcEditor)
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _amountCalcEditor
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _amountCalcEditor
 
                 Else
 
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _textItemAmount
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144010416)).ColumnEdit = _textItemAmount
 
                 End If
 
                 If FormLauncher.IsPrinted Then
 
                     _gridControl.RepositoryItems.Add(_amountCalcEditor)
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _amountCalcEditor
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _amountCalcEditor
 
                 Else
 
-                    GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _textItemAmount
+                    _gridView2.Columns(CallerVerifier.GetString2(-1144113078)).ColumnEdit = _textItemAmount
 
                 End If
 
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
 
-            If GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144011206)) IsNot Nothing Then Exit Sub
+            If _gridView2.Columns(CallerVerifier.GetString2(-1144011206)) IsNot Nothing Then Exit Sub
 
             Dim seccion As New GridColumn()
             seccion.FieldName = CallerVerifier.GetString2(-1144011206)
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class RecordEditForm2
             seccion.DisplayFormat.FormatString = CallerVerifier.GetString2(-1144251394) + FormLauncher.ColorSchemeIndex.ToString()
             seccion.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
             seccion.VisibleIndex = 8
-            GetSecondaryGridView().Columns.Add(seccion)
+            _gridView2.Columns.Add(seccion)
 
             seccion = New GridColumn()
             seccion.FieldName = CallerVerifier.GetString2(-1144745488)
@@ -209,10 +209,10 @@ Partial Public NotInheritable Class RecordEditForm2
             seccion.OptionsColumn.AllowEdit = False
             seccion.VisibleIndex = 100
             seccion.OptionsColumn.ShowInCustomizationForm = False
-            GetSecondaryGridView().Columns.Add(seccion)
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).OptionsColumn.AllowEdit = False
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).AppearanceCell.BackColor = Color.LemonChiffon
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).Caption = CallerVerifier.GetString2(-1144745513)
+            _gridView2.Columns.Add(seccion)
+            _gridView2.Columns(CallerVerifier.GetString2(-1144745529)).OptionsColumn.AllowEdit = False
+            _gridView2.Columns(CallerVerifier.GetString2(-1144745529)).AppearanceCell.BackColor = Color.LemonChiffon
+            _gridView2.Columns(CallerVerifier.GetString2(-1144745529)).Caption = CallerVerifier.GetString2(-1144745513)
 
             seccion = New GridColumn()
             seccion.FieldName = CallerVerifier.GetString2(-1143014818)
@@ -223,11 +223,11 @@ Partial Public NotInheritable Class RecordEditForm2
             seccion.UnboundExpression = CallerVerifier.GetString2(-1142752656)
 
             seccion.OptionsColumn.AllowEdit = True
-            seccion.VisibleIndex = GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).VisibleIndex + 1
+            seccion.VisibleIndex = _gridView2.Columns(CallerVerifier.GetString2(-1144229648)).VisibleIndex + 1
             seccion.OptionsColumn.ShowInCustomizationForm = False
-            GetSecondaryGridView().Columns.Add(seccion)
+            _gridView2.Columns.Add(seccion)
 
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143014818)).ColumnEdit = _textItemAmount
+            _gridView2.Columns(CallerVerifier.GetString2(-1143014818)).ColumnEdit = _textItemAmount
 
 
         Catch ex As Exception
@@ -244,69 +244,69 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Try
 
-            GetSecondaryGridView().Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517773), CallerVerifier.GetString2(-1144033904)))
-            GetSecondaryGridView().Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517823), CallerVerifier.GetString2(-1144033904)))
+            _gridView2.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517773), CallerVerifier.GetString2(-1144033904)))
+            _gridView2.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517823), CallerVerifier.GetString2(-1144033904)))
             AddComputedColumns()
 
-            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144101327))
+            GridHelper.HideGridColumn(_gridView2, CallerVerifier.GetString2(-1144101327))
 
-            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745669))
+            GridHelper.HideGridColumn(_gridView2, CallerVerifier.GetString2(-1144745669))
 
-            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745488))
+            GridHelper.HideGridColumn(_gridView2, CallerVerifier.GetString2(-1144745488))
 
-            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144506837))
+            GridHelper.HideGridColumn(_gridView2, CallerVerifier.GetString2(-1144506837))
 
-            GridHelper.HideGridColumn(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745529))
+            GridHelper.HideGridColumn(_gridView2, CallerVerifier.GetString2(-1144745529))
 
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837)).OptionsColumn.AllowEdit = False
+            _gridView2.Columns(CallerVerifier.GetString2(-1144506837)).OptionsColumn.AllowEdit = False
 
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)).Width = 80
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123753)).Width = 230
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144309511)).Width = 80
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212466)).Width = 60
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144126548)).Width = 55
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)).Width = 60
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212110)).Width = 60
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144010416)).Width = 70
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123361)).Width = 50
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144122903)).Width = 60
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144011206)).Width = 70
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362181)).Width = 50
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362161)).Width = 50
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143362093)).Width = 50
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)).Width = 40
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144110079)).Width = 70
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144113078)).Width = 80
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144746504)).Width = 45
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)).Width = 80
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144745529)).Width = 70
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144229648)).Width = 40
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1143014818)).Width = 40
+            _gridView2.Columns(CallerVerifier.GetString2(-1144315611)).Width = 80
+            _gridView2.Columns(CallerVerifier.GetString2(-1144123753)).Width = 230
+            _gridView2.Columns(CallerVerifier.GetString2(-1144309511)).Width = 80
+            _gridView2.Columns(CallerVerifier.GetString2(-1144212466)).Width = 60
+            _gridView2.Columns(CallerVerifier.GetString2(-1144126548)).Width = 55
+            _gridView2.Columns(CallerVerifier.GetString2(-1144212035)).Width = 60
+            _gridView2.Columns(CallerVerifier.GetString2(-1144212110)).Width = 60
+            _gridView2.Columns(CallerVerifier.GetString2(-1144010416)).Width = 70
+            _gridView2.Columns(CallerVerifier.GetString2(-1144123361)).Width = 50
+            _gridView2.Columns(CallerVerifier.GetString2(-1144122903)).Width = 60
+            _gridView2.Columns(CallerVerifier.GetString2(-1144011206)).Width = 70
+            _gridView2.Columns(CallerVerifier.GetString2(-1143362181)).Width = 50
+            _gridView2.Columns(CallerVerifier.GetString2(-1143362161)).Width = 50
+            _gridView2.Columns(CallerVerifier.GetString2(-1143362093)).Width = 50
+            _gridView2.Columns(CallerVerifier.GetString2(-1144125052)).Width = 40
+            _gridView2.Columns(CallerVerifier.GetString2(-1144110079)).Width = 70
+            _gridView2.Columns(CallerVerifier.GetString2(-1144113078)).Width = 80
+            _gridView2.Columns(CallerVerifier.GetString2(-1144746504)).Width = 45
+            _gridView2.Columns(CallerVerifier.GetString2(-1144123118)).Width = 80
+            _gridView2.Columns(CallerVerifier.GetString2(-1144745529)).Width = 70
+            _gridView2.Columns(CallerVerifier.GetString2(-1144229648)).Width = 40
+            _gridView2.Columns(CallerVerifier.GetString2(-1143014818)).Width = 40
 
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144126548), FormLauncher.UnitPrecision)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144126548), FormLauncher.UnitPrecision)
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144212035), FormLauncher.QuantityPrecision)
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144212110), FormLauncher.QuantityPrecision)
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144010416), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144212035), FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144212110), FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144010416), FormLauncher.ColorSchemeIndex)
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144122903), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144122903), FormLauncher.ColorSchemeIndex)
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144110079), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144113078), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144110079), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144113078), FormLauncher.ColorSchemeIndex)
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144123361), 2)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144123361), 2)
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143362181), 2)
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143362161), 2)
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143362093), 2)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1143362181), 2)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1143362161), 2)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1143362093), 2)
 
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1144229648), FormLauncher.ColorSchemeIndex)
-            GridHelper.FormatNumericColumnDecimals(GetSecondaryGridView(), CallerVerifier.GetString2(-1143014818), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1144229648), FormLauncher.ColorSchemeIndex)
+            GridHelper.FormatNumericColumnDecimals(_gridView2, CallerVerifier.GetString2(-1143014818), FormLauncher.ColorSchemeIndex)
 
-            GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
+            _gridView2.Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
 
-            GridHelper.FixColumns(_gridControl, GetSecondaryGridView(), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480086), String.Empty))
+            GridHelper.FixColumns(_gridControl, _gridView2, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480086), String.Empty))
 
         Catch ex As Exception
 

@@ -39,7 +39,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
             ' Without this second right, the seventh button is hidden. A locked form also closes.
             If Not MainMenuHelper.IsFeatureAllowed(7, CallerVerifier.GetString2(-1144247524)) Then
-                GetSeventhButton().Visibility = BarItemVisibility.Never
+                SeventhButton.Visibility = BarItemVisibility.Never
                 If _isLocked = True Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 7 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     _closeRequested = True
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 End If
             End If
             Cursor = Cursors.WaitCursor
-            GetSecondaryGridView().Appearance.GroupRow.ForeColor = Color.FromName(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517730), CallerVerifier.GetString2(-1144517786))))
+            _gridView2.Appearance.GroupRow.ForeColor = Color.FromName(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517730), CallerVerifier.GetString2(-1144517786))))
             AddHandler _searchLookUpItem.CloseUp, AddressOf OnFilterCloseUp
             _selectedIds.Clear()
             _amounts.Clear()
@@ -62,8 +62,8 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
             _activeFilter = CallerVerifier.GetString2(-1144101327)
             _bindingControls = GridHelper.CollectFormControls(Me, _currentRecord)
-            FormLauncher.ApplyParentColors(GetSecondTextEdit())
-            FormLauncher.ApplyParentColors(GetFirstTextEdit())
+            FormLauncher.ApplyParentColors(SecondTextEdit)
+            FormLauncher.ApplyParentColors(FirstTextEdit)
             ServiceRegistry.SetSlot09(Me)
             _detailColumns = DataAccess2.GetTableSchema(_detailTableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144250686), _detailColumns)
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class RecordEditForm2
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144229648), CallerVerifier.GetString2(-1144229390), _detailColumns)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1143016827), CallerVerifier.GetString2(-1143016814), _detailColumns)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144397672), CallerVerifier.GetString2(-1143016770), _detailColumns)
-            GetSecondaryGridView().OptionsView.ColumnAutoWidth = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517526), False))
+            _gridView2.OptionsView.ColumnAutoWidth = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517526), False))
             ' These arrays hold one slot per detail field, so they must be sized after the detail
             ' schema is loaded.
             _originalValues = DataAccess.CreateBlankStrings(_detailColumns.Fields.Count)
@@ -103,13 +103,13 @@ Partial Public NotInheritable Class RecordEditForm2
             End If
             ' All seven masks share one prefix with ColorSchemeIndex appended, so the displayed
             ' precision matches the Math.Round places used in RecalculateTotals.
-            GetSixthTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTotalCalcEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetThirdTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetFifthTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetFourthTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetEighthTextEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetOperatingCostTextEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            SixthTextBox.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            _calc1.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            ThirdTextBox.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            FifthTextBox.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            FourthTextBox.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            EighthTextEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            OperatingCostTextEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             ' DataAccess.ControlTypeName is shared query text. It is executed right away and then
             ' overwritten at 149 and by later queries, so it must not be read back expecting this
             ' SQL.
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         _autoSave = reader(CallerVerifier.GetString2(-1142748674))
                         _publicFlag1 = reader(CallerVerifier.GetString2(-1142748735))
                         _number5 = reader(CallerVerifier.GetString2(-1142748759))
-                        GetExtraFieldEdit().Visible = reader(CallerVerifier.GetString2(-1142748745))
+                        ExtraFieldEdit.Visible = reader(CallerVerifier.GetString2(-1142748745))
                         quinaryLabel.Text = reader(CallerVerifier.GetString2(-1143667916))
                         quaternaryLabel.Text = reader(CallerVerifier.GetString2(-1143667938))
                         ' The quaternary lookup is hidden when the quinary label is empty. The
@@ -144,9 +144,9 @@ Partial Public NotInheritable Class RecordEditForm2
                         ' An empty caption from the record hides the tab page instead of leaving
                         ' it untitled.
                         If DataAccess.ControlTypeName.Length > 0 Then
-                            GetSecondTabPage2().Text = DataAccess.ControlTypeName
+                            SecondTabPage2.Text = DataAccess.ControlTypeName
                         Else
-                            GetSecondTabPage2().PageVisible = False
+                            SecondTabPage2.PageVisible = False
                         End If
                     Catch ex As Exception
                         GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142748813) & ex.Message.ToString, 10000)
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         _autoSave = reader(CallerVerifier.GetString2(-1142748674))
                         _publicFlag1 = reader(CallerVerifier.GetString2(-1142748735))
                         _number5 = reader(CallerVerifier.GetString2(-1142748759))
-                        GetExtraFieldEdit().Visible = reader(CallerVerifier.GetString2(-1142748745))
+                        ExtraFieldEdit.Visible = reader(CallerVerifier.GetString2(-1142748745))
                         quinaryLabel.Text = reader(CallerVerifier.GetString2(-1143667916))
                         quaternaryLabel.Text = reader(CallerVerifier.GetString2(-1143667938))
                         If quinaryLabel.Text.Length = 0 Then
@@ -172,9 +172,9 @@ Partial Public NotInheritable Class RecordEditForm2
                         End If
                         DataAccess.ControlTypeName = reader(CallerVerifier.GetString2(-1142748822))
                         If DataAccess.ControlTypeName.Length > 0 Then
-                            GetSecondTabPage2().Text = DataAccess.ControlTypeName
+                            SecondTabPage2.Text = DataAccess.ControlTypeName
                         Else
-                            GetSecondTabPage2().PageVisible = False
+                            SecondTabPage2.PageVisible = False
                         End If
                     Catch ex As Exception
                         GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142748813) & ex.Message.ToString, 10000)
@@ -196,21 +196,21 @@ Partial Public NotInheritable Class RecordEditForm2
             ' keep their designer state.
             If MainMenuHelper.SentinelValue = 784512 Then
                 If CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144101506) Then
-                    GetFirstMenuItem().Enabled = True
-                    GetToolbarSubMenu().Enabled = True
+                    FirstMenuItem.Enabled = True
+                    ToolbarSubMenu.Enabled = True
                 Else
-                    GetFirstMenuItem().Enabled = False
-                    GetToolbarSubMenu().Enabled = False
+                    FirstMenuItem.Enabled = False
+                    ToolbarSubMenu.Enabled = False
                 End If
             End If
             ' A locked form always starts on record 0, a blank record, instead of _recordId.
             If _isLocked = True Then
                 Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142748855))
-                GetFifthButton().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                FifthButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                 SelectRecord(0)
                 LoadRecord()
             Else
-                GetFifthButton().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                FifthButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                 SelectRecord(_recordId)
             End If
             PrepareForm()
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' Translation, cursor reset and focus run even when loading fails.
             TranslationModule.TranslateForm(Me, _barManager, Nothing)
             Cursor = Cursors.Arrow
-            GetFirstLookUp().Select()
+            FirstLookUp.Select()
         End Try
     End Sub
     Private Sub LoadItems()
@@ -278,13 +278,13 @@ Partial Public NotInheritable Class RecordEditForm2
             GridHelper.FillControlValues(0, Me, _bindingControls, _controlValues)
             ' And evaluates both sides, so the lookup is validated even for record 0. OriginalId
             ' stays 0 for a new record or an invalid lookup.
-            If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) And recordId > 0 Then
-                OriginalId = GetFirstLookUp().EditValue
+            If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) And recordId > 0 Then
+                OriginalId = FirstLookUp.EditValue
             Else
                 OriginalId = 0
             End If
             IsLoading = False
-            ' True skips RefreshDetails. The detail grid is rebuilt from what LoadDetailGrid
+            ' True skips OnSourceValueChanged. The detail grid is rebuilt from what LoadGrid
             ' reads.
             BindDetails(True)
             If _activeView IsNot Nothing Then
@@ -321,13 +321,13 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub UpdateCounters()
         Try
             If _activeView Is Nothing Then
-                GetStatusItemThree().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246595)
-                GetRowIndexStatusItem().Caption = CallerVerifier.GetString2(-1144099316)
+                StatusItemThree.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246595)
+                RowIndexStatusItem.Caption = CallerVerifier.GetString2(-1144099316)
             Else
-                GetStatusItemThree().Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246646), _activeView.RowCount)
+                StatusItemThree.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246646), _activeView.RowCount)
                 ' Row handles are 0-based, so handle 0 shows as 1. Group rows have negative
                 ' handles and show 0 or less.
-                GetRowIndexStatusItem().Caption = (_activeView.FocusedRowHandle + 1).ToString
+                RowIndexStatusItem.Caption = (_activeView.FocusedRowHandle + 1).ToString
             End If
         Catch ex As Exception
         End Try
@@ -339,20 +339,20 @@ Partial Public NotInheritable Class RecordEditForm2
 
             If _recordId.ToString.Length > 0 Then
                 If Not skipRefresh Then
-                    RefreshDetails(Nothing, Nothing)
+                    OnSourceValueChanged(Nothing, Nothing)
                 End If
                 UpdateSearchText()
-                LoadDetailGrid()
-                GridHelper.ApplyColumnLayout(GetSecondaryGridView(), _detailColumns, _columnNames)
+                LoadGrid()
+                GridHelper.ApplyColumnLayout(_gridView2, _detailColumns, _columnNames)
                 ConfigureLookUpColumns()
-                ConfigureGridView(GetSecondaryGridView())
-                ' The totals sum grid columns, so they must run after LoadDetailGrid and the
+                ConfigureGridView(_gridView2)
+                ' The totals sum grid columns, so they must run after LoadGrid and the
                 ' column layout. _amount6 and _amount7 then capture the freshly computed values.
                 RecalculateTotals()
                 UpdateCaptions()
-                _amount6 = GetInvoiceTotalEdit().EditValue
-                _amount7 = GetSixthTextEdit().EditValue
-                RefreshGroupSelection(GetSecondaryGridView().FocusedRowHandle)
+                _amount6 = InvoiceTotalEdit.EditValue
+                _amount7 = SixthTextEdit.EditValue
+                RefreshGroupSelection(_gridView2.FocusedRowHandle)
             Else
                 _gridControl.DataSource = Nothing
                 TableLoader.DetailTable.Rows.Clear()
@@ -367,37 +367,37 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             ' An empty box, or one holding that marker text, clears the paired description instead
             ' of querying.
-            If GetFirstTextEdit().Text = CallerVerifier.GetString2(-1144099316) Or GetFirstTextEdit().Text.Length = 0 Then
-                GetFifthTextEdit().Text = String.Empty
+            If FirstTextEdit.Text = CallerVerifier.GetString2(-1144099316) Or FirstTextEdit.Text.Length = 0 Then
+                FifthTextEdit.Text = String.Empty
             Else
                 ' Single quotes are doubled so the typed text stays inside the SQL string literal.
-                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143943933) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030458) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144029953) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1142748556) & GetFirstTextEdit().Text.Replace("'", "''") & CallerVerifier.GetString2(-1144100262)
-                GetFifthTextEdit().Text = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143943933) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030458) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144029953) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1142748556) & FirstTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144100262)
+                FifthTextEdit.Text = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
             End If
 
-            If GetSecondTextEdit().Text = CallerVerifier.GetString2(-1144099316) Or GetSecondTextEdit().Text.Length = 0 Then
-                GetFourthTextEdit().Text = String.Empty
+            If SecondTextEdit.Text = CallerVerifier.GetString2(-1144099316) Or SecondTextEdit.Text.Length = 0 Then
+                FourthTextEdit.Text = String.Empty
             Else
-                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143943933) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030458) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144029953) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1142748556) & GetSecondTextEdit().Text.Replace("'", "''") & CallerVerifier.GetString2(-1144100262)
-                GetFourthTextEdit().Text = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143943933) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030458) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144029953) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1142748556) & SecondTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144100262)
+                FourthTextEdit.Text = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Public Sub RecalculateTotals()
         Try
-            GetSixthTextBox().EditValue = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
-            GetTotalCalcEdit().EditValue = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), CallerVerifier.GetString2(-1144122903), String.Empty, String.Empty, True)
-            Dim otherAmount As Decimal = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), CallerVerifier.GetString2(-1143014818), String.Empty, String.Empty, True)
+            SixthTextBox.EditValue = GridHelper.SumGridColumnRounded(_gridView2, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
+            _calc1.EditValue = GridHelper.SumGridColumnRounded(_gridView2, CallerVerifier.GetString2(-1144122903), String.Empty, String.Empty, True)
+            Dim otherAmount As Decimal = GridHelper.SumGridColumnRounded(_gridView2, CallerVerifier.GetString2(-1143014818), String.Empty, String.Empty, True)
             ' ColorSchemeIndex is the number of decimal places for every amount here, and
             ' Math.Round accepts only 0 to 28. AwayFromZero turns 2.345 at two places into 2.35,
             ' where the default banker's rounding would give 2.34.
-            GetThirdTextBox().EditValue = Math.Round((GetSixthTextBox().EditValue - GetTotalCalcEdit().EditValue) + otherAmount, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
-            GetFifthTextBox().EditValue = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
+            ThirdTextBox.EditValue = Math.Round((SixthTextBox.EditValue - _calc1.EditValue) + otherAmount, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
+            FifthTextBox.EditValue = GridHelper.SumGridColumnRounded(_gridView2, CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
             ' Fourth is the third figure plus the fifth. For example, 100.00 - 20.00 + 5.00 gives
             ' 85.00 for third, and adding a fifth of 19.00 gives 104.00 for fourth.
-            GetFourthTextBox().EditValue = Math.Round(((GetSixthTextBox().EditValue - GetTotalCalcEdit().EditValue) + otherAmount) + GetFifthTextBox().EditValue, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
-            GetVatTotalEdit().EditValue = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), CallerVerifier.GetString2(-1144126548), String.Empty, String.Empty, True)
+            FourthTextBox.EditValue = Math.Round(((SixthTextBox.EditValue - _calc1.EditValue) + otherAmount) + FifthTextBox.EditValue, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
+            VatTotalEdit.EditValue = GridHelper.SumGridColumnRounded(_gridView2, CallerVerifier.GetString2(-1144126548), String.Empty, String.Empty, True)
             RecalculateTotals2()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144506763) & ex.Message.ToString, 10000)
@@ -409,10 +409,10 @@ Partial Public NotInheritable Class RecordEditForm2
                 ' VB And does not short-circuit, so the lookup is validated even when ActiveState
                 ' is 0. The eighth edit is overwritten only outside loading, so values read from
                 ' the record survive SelectRecord.
-                If ActiveState <> 0 And GridHelper.ValidateLookUpEdit(GetSecondLookUp2(), String.Empty, False, False) Then
+                If ActiveState <> 0 And GridHelper.ValidateLookUpEdit(SecondLookUp2, String.Empty, False, False) Then
                     ' This rounds to exactly 2 places whatever ColorSchemeIndex is, even though
                     ' this edit's mask takes its precision from ColorSchemeIndex.
-                    GetEighthTextEdit().EditValue = Math.Round(GetFourthTextBox().EditValue, 2, MidpointRounding.AwayFromZero)
+                    EighthTextEdit.EditValue = Math.Round(FourthTextBox.EditValue, 2, MidpointRounding.AwayFromZero)
                 End If
             End If
         Catch ex As Exception

@@ -108,7 +108,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub UpdateBarVisibility()
         Try
             EighthButton.Visibility = CType(CInt(Not _isLocked), BarItemVisibility)
-            SecondBar.Visible = Not _isLocked
+            _bar2.Visible = Not _isLocked
 
             ' The bar items are hidden only when both the grid control and the grid view are
             ' Nothing. Either one being set shows them.
@@ -161,13 +161,13 @@ Partial Public NotInheritable Class RecordEditForm2
             EleventhTextEdit.EditValue = String.Empty
 
             ResetEditors()
-            ClearDetails()
+            ClearDetailFields()
             ' The in-progress flag is reset before BindDetails(False) runs.
             _isInProgress = False
             BindDetails(False)
             ' Detaches the grid before clearing the details rows, so the grid does not draw the
             ' table while it is being emptied.
-            GridControl.DataSource = Nothing
+            _grid1.DataSource = Nothing
             TableLoader.DetailsTable.Rows.Clear()
         Catch ex As Exception
         End Try
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     RefreshForm()
                     UpdateCaptions()
                 End If
-                GridControl.Select()
+                _grid1.Select()
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142001352) & ex.Message.ToString, 10000)

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Function BuildIdList() As String
         Try
             Dim com As String = String.Empty
-            Dim qur As String = GridHelper.JoinAllColumnValues(GetSecondaryGridView(), CallerVerifier.GetString2(-1144745669), CallerVerifier.GetString2(-1144066343))
+            Dim qur As String = GridHelper.JoinAllColumnValues(_gridView2, CallerVerifier.GetString2(-1144745669), CallerVerifier.GetString2(-1144066343))
             ' The query text goes into the shared DataAccess.ControlTypeName and replaces whatever
             ' text it held.
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142747415) & qur & CallerVerifier.GetString2(-1142747469)
@@ -52,11 +52,11 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             Dim tmp As String = String.Empty
 
-            For i As Integer = 0 To GetSecondaryGridView().DataRowCount - 1
+            For i As Integer = 0 To _gridView2.DataRowCount - 1
                 ' Only cells that IsCellNonZero accepts are joined. An empty string means no such
                 ' cell or an error.
-                If GridHelper.IsCellNonZero(GetSecondaryGridView(), fld, i) Then
-                    tmp += GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(fld)) & CallerVerifier.GetString2(-1144066343)
+                If GridHelper.IsCellNonZero(_gridView2, fld, i) Then
+                    tmp += _gridView2.GetRowCellValue(i, _gridView2.Columns(fld)) & CallerVerifier.GetString2(-1144066343)
                 End If
             Next
             If tmp.Length > 0 Then
@@ -102,8 +102,8 @@ Partial Public NotInheritable Class RecordEditForm2
 
             _hasChanges = True
             If _includeExtras Then RecalculateAll()
-            For i = 0 To GetSecondaryGridView().DataRowCount - 1
-                Dim row As DataRow = GetSecondaryGridView().GetDataRow(i)
+            For i = 0 To _gridView2.DataRowCount - 1
+                Dim row As DataRow = _gridView2.GetDataRow(i)
                 ' SetAdded changes each row's state to Added, so a later update of the table sends
                 ' these loaded lines as new rows rather than as edits of existing ones.
                 row.SetAdded()
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' even after the empty-list and no-data messages, and the two lists are cleared unless
             ' _includeExtras is set.
             RecalculateTotals()
-            RefreshState()
+            UpdateGrouping()
             If Not _includeExtras Then
                 If _itemList IsNot Nothing Then _itemList.Clear()
                 If _allowedValues IsNot Nothing Then _allowedValues.Clear()
@@ -126,15 +126,15 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             _gridControl.BeginUpdate()
 
-            For i = 0 To GetSecondaryGridView().DataRowCount - 1
+            For i = 0 To _gridView2.DataRowCount - 1
                 ' Each row is focused in turn, so the last data row is left focused when the loop
                 ' ends.
-                GetSecondaryGridView().FocusedRowHandle = i
-                If Not GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
-                    If GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144101327))).ToString.Length > 0 Then
+                _gridView2.FocusedRowHandle = i
+                If Not _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+                    If _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144101327))).ToString.Length > 0 Then
                         ' Only rows whose amount is still 0 are recalculated, so amounts already
                         ' on a row, including ones typed by hand, are kept.
-                        If GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035))) = 0 Then
+                        If _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144212035))) = 0 Then
                             RecalculateRow(i)
                         End If
                     End If
@@ -151,17 +151,17 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub RecalculateRow(ByVal index As Integer)
         Try
             ' A row with no account gets amount 0 and no lookup is made.
-            If GetSecondaryGridView().GetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
-                GetSecondaryGridView().SetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), 0)
+            If _gridView2.GetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) Is DBNull.Value Then
+                _gridView2.SetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), 0)
             Else
-                Dim cod_conto As Integer = GetSecondaryGridView().GetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144315611)))
+                Dim cod_conto As Integer = _gridView2.GetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))
                 Dim cod_centro_costo As Integer = 0
                 Dim cod_progetto As Integer = 0
                 If CategoryLabel.Length > 0 And _publicFlag1 And _number5 > 0 And IsActive Then
                     ' The cost-centre and project values come from the lookups only when they
                     ' validate. Otherwise they stay 0.
-                    If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then cod_centro_costo = GetSearchLookUp().EditValue
-                    If GridHelper.ValidateLookUpEdit(GetFirstLookUp(), String.Empty, False, False) Then cod_progetto = GetFirstLookUp().EditValue
+                    If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) Then cod_centro_costo = SearchLookUp.EditValue
+                    If GridHelper.ValidateLookUpEdit(FirstLookUp, String.Empty, False, False) Then cod_progetto = FirstLookUp.EditValue
                     _amount1 = ExportHelper.QueryDecimal(cod_conto, cod_centro_costo, cod_progetto, _number5)
                 Else
                     _amount1 = 0
@@ -172,14 +172,14 @@ Partial Public NotInheritable Class RecordEditForm2
                     ' With no configured amount for this account, the amount is read from the
                     ' category data. Math.Round rounds midpoints to even: with RoundingDigits = 2,
                     ' 10.125 becomes 10.12 and 10.135 becomes 10.14.
-                    GetSecondaryGridView().SetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144044582) & CategoryLabel & CallerVerifier.GetString2(-1142746538) & cod_conto.ToString & CallerVerifier.GetString2(-1144100262)), FormLauncher.RoundingDigits))
+                    _gridView2.SetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144044582) & CategoryLabel & CallerVerifier.GetString2(-1142746538) & cod_conto.ToString & CallerVerifier.GetString2(-1144100262)), FormLauncher.RoundingDigits))
                 ElseIf CategoryLabel.Length > 0 And _amount1 > 0 Then
-                    GetSecondaryGridView().SetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(_amount1, FormLauncher.RoundingDigits))
+                    _gridView2.SetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(_amount1, FormLauncher.RoundingDigits))
                     ' This column is only written when a configured amount is found; the fallback
                     ' branch above leaves it as it was.
-                    GetSecondaryGridView().SetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144123118)), ExportHelper.BuildStatusSql(cod_conto, cod_centro_costo, _number5))
+                    _gridView2.SetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144123118)), ExportHelper.BuildStatusSql(cod_conto, cod_centro_costo, _number5))
                 Else
-                    GetSecondaryGridView().SetRowCellValue(index, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144212035)), 0)
+                    _gridView2.SetRowCellValue(index, _gridView2.Columns(CallerVerifier.GetString2(-1144212035)), 0)
                 End If
             End If
         Catch
@@ -190,18 +190,18 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             ConfigureSourceEdit(False)
             ' The source text is kept in Tag and passed to the binding from there. This editor and
-            ' GetLookUpEditor are built from identical text.
-            GetSecondLookUp2().Tag = CallerVerifier.GetString2(-1142746572) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
+            ' LookUpEditor are built from identical text.
+            SecondLookUp2.Tag = CallerVerifier.GetString2(-1142746572) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
 
-            GridHelper.BindLookUpFromFile(GetSecondLookUp2(), CStr(GetSecondLookUp2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(SecondLookUp2, CStr(SecondLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 12)
 
-            GetLookUpEditor().Tag = CallerVerifier.GetString2(-1142746572) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
+            LookUpEditor.Tag = CallerVerifier.GetString2(-1142746572) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
 
-            GridHelper.BindLookUpFromFile(GetLookUpEditor(), CStr(GetLookUpEditor().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(LookUpEditor, CStr(LookUpEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 12)
 
-            GetLookUpSelector().Tag = CallerVerifier.GetString2(-1143354309) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144399821), String.Empty, False) & CallerVerifier.GetString2(-1143353982)
+            LookUpSelector.Tag = CallerVerifier.GetString2(-1143354309) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144399821), String.Empty, False) & CallerVerifier.GetString2(-1143353982)
 
-            GridHelper.BindLookUpFromFile(GetLookUpSelector(), CStr(GetLookUpSelector().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(LookUpSelector, CStr(LookUpSelector.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
 
             secondaryLookUp.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
 
@@ -230,23 +230,23 @@ Partial Public NotInheritable Class RecordEditForm2
             ' The join text differs by backend, in the same way as the readers in BuildIdList.
             If DataAccess.IsDirty Then join = CallerVerifier.GetString2(-1144929083)
 
-            GetSearchLookUp().Tag = CallerVerifier.GetString2(-1144929100) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144118488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144929184), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144929204) & join & CallerVerifier.GetString2(-1142745959)
+            SearchLookUp.Tag = CallerVerifier.GetString2(-1144929100) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144118488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144929184), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144929204) & join & CallerVerifier.GetString2(-1142745959)
 
-            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUp(), GetSearchLookUp().Properties.View, CStr(GetSearchLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(SearchLookUp, SearchLookUp.Properties.View, CStr(SearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), String.Empty, True, True)
 
             ApplyActiveFilter()
 
             ' The auto-filter row follows the stored setting and is off when the setting is
             ' missing.
-            GetSearchLookUp().Properties.View.OptionsView.ShowAutoFilterRow = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False)
+            SearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False)
 
             ' Both search editors share one source text, so they list the same rows. The active
-            ' filter above applies only to GetSearchLookUp.
-            GetDescriptionSearchLookUp().Tag = GetSearchLookUp().Tag
+            ' filter above applies only to SearchLookUp.
+            DescriptionSearchLookUp.Tag = SearchLookUp.Tag
 
-            GridHelper.BindSearchLookUpFromDatabase(GetDescriptionSearchLookUp(), GetDescriptionSearchLookUp().Properties.View, CStr(GetDescriptionSearchLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), String.Empty, True, True)
+            GridHelper.BindSearchLookUpFromDatabase(DescriptionSearchLookUp, DescriptionSearchLookUp.Properties.View, CStr(DescriptionSearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102471), String.Empty, True, True)
 
-            GetDescriptionSearchLookUp().Properties.View.OptionsView.ShowAutoFilterRow = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False)
+            DescriptionSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False)
         Catch
         End Try
     End Sub
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             ' bce = True forces the unrestricted source even when the form is locked.
             If Not _isLocked Or bce Then
-                GetFirstLookUp().Tag = CallerVerifier.GetString2(-1142745730) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144341662)
+                FirstLookUp.Tag = CallerVerifier.GetString2(-1142745730) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144341662)
             Else
 
                 ' The restricted list is used only when the flag setting is 1 and the list setting
@@ -264,12 +264,12 @@ Partial Public NotInheritable Class RecordEditForm2
                     ' The stored list uses ';'. It is rewritten with ',' before it goes into the
                     ' query text.
                     Dim der As String = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142428641), String.Empty).ToString.Replace(";"c, ","c)
-                    GetFirstLookUp().Tag = CallerVerifier.GetString2(-1142745439) & der & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144341662)
+                    FirstLookUp.Tag = CallerVerifier.GetString2(-1142745439) & der & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144341662)
                 Else
-                    GetFirstLookUp().Tag = CallerVerifier.GetString2(-1142745098) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144341662)
+                    FirstLookUp.Tag = CallerVerifier.GetString2(-1142745098) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144341662)
                 End If
             End If
-            GridHelper.BindLookUpFromFile(GetFirstLookUp(), CStr(GetFirstLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1144905401), False, 12)
+            GridHelper.BindLookUpFromFile(FirstLookUp, CStr(FirstLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1144905401), False, 12)
         Catch
         End Try
     End Sub
@@ -279,11 +279,11 @@ Partial Public NotInheritable Class RecordEditForm2
             If _isLocked Then
                 ' When locked, a fixed filter limits the choices. Unlocking clears and disables
                 ' it.
-                GetSearchLookUp().Properties.View.ActiveFilterString = CallerVerifier.GetString2(-1142745317)
-                GetSearchLookUp().Properties.View.ActiveFilterEnabled = True
+                SearchLookUp.Properties.View.ActiveFilterString = CallerVerifier.GetString2(-1142745317)
+                SearchLookUp.Properties.View.ActiveFilterEnabled = True
             Else
-                GetSearchLookUp().Properties.View.ActiveFilterString = String.Empty
-                GetSearchLookUp().Properties.View.ActiveFilterEnabled = False
+                SearchLookUp.Properties.View.ActiveFilterString = String.Empty
+                SearchLookUp.Properties.View.ActiveFilterEnabled = False
             End If
         Catch
         End Try
@@ -329,10 +329,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 ' The steps below run only when the whole script run reports success. On failure
                 ' the form stays open with its data.
-                If DataAccess2.RunScriptsWithProgressAndSql(Me, lstupdquer, 30, Nothing, 2, False, GetProgressBarItem(), CallerVerifier.GetString2(-1144024499), GetProgressBarRepository(), True, String.Empty) Then
+                If DataAccess2.RunScriptsWithProgressAndSql(Me, lstupdquer, 30, Nothing, 2, False, _editItem1, CallerVerifier.GetString2(-1144024499), _progressRepository1, True, String.Empty) Then
                     ' EditValue is converted with CInt, so the first lookup must hold a value at
                     ' this point.
-                    ReportExporter.AssignNextId(CInt(GetFirstLookUp().EditValue))
+                    ReportExporter.AssignNextId(CInt(FirstLookUp.EditValue))
                     If DataAccess.IsDirty Then
                         ExportHelper.LogSessionFlag(False)
                         ExportHelper.LogSessionState(False)
@@ -365,12 +365,12 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub CollectPendingRowIds()
         Try
-            For i = 0 To GetSecondaryGridView().DataRowCount - 1
-                If Not GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then
+            For i = 0 To _gridView2.DataRowCount - 1
+                If Not _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))) Is DBNull.Value Then
                     ' Only positive ids are added, each only once. Ids already in _selectedIds are
                     ' kept, and the list must already exist.
-                    If GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))) > 0 And Not _selectedIds.Contains(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837)))) Then
-                        _selectedIds.Add(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns(CallerVerifier.GetString2(-1144506837))))
+                    If _gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))) > 0 And Not _selectedIds.Contains(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837)))) Then
+                        _selectedIds.Add(_gridView2.GetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144506837))))
                     End If
                 End If
             Next

@@ -30,8 +30,8 @@ Partial Public NotInheritable Class RecordEditForm2
                                                      "</id>" &
                                                      "</dt_mafibl>'")
             For iii = 0 To _selectedIds.Count - 1
-                Dim cmimi As Decimal = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), "ser", "nrrendor", CStr(_selectedIds(iii)), True)
-                Dim sasia_ASDA As String = IIf(_isLocked, "", _recordId.ToString) & "," & _selectedIds(iii).ToString & "," & _amounts(iii).ToString.Replace(",", ".") & "," & (cmimi / _amounts(iii)).ToString.Replace(",", ".") & "," & cmimi.ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(GetSecondaryGridView(), "data", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(GetSecondaryGridView(), "dbi", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(GetSecondaryGridView(), "tvsh", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(GetSecondaryGridView(), "", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".")
+                Dim cmimi As Decimal = GridHelper.SumGridColumnRounded(_gridView2, "ser", "nrrendor", CStr(_selectedIds(iii)), True)
+                Dim sasia_ASDA As String = IIf(_isLocked, "", _recordId.ToString) & "," & _selectedIds(iii).ToString & "," & _amounts(iii).ToString.Replace(",", ".") & "," & (cmimi / _amounts(iii)).ToString.Replace(",", ".") & "," & cmimi.ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(_gridView2, "data", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(_gridView2, "dbi", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(_gridView2, "tvsh", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".") & "," & GridHelper.SumGridColumnRounded(_gridView2, "", "nrrendor", CStr(_selectedIds(iii)), True).ToString.Replace(",", ".")
                 DataAccess.ControlTypeName = "exec [dbo].[sp_update_stock_tesh_me_rimrso] @DataXML = N'<dt_mafbi_rt>" & sasia_ASDA & "</dt_mafbi_rt>'"
                 _hiddenColumns.Add(DataAccess.ControlTypeName)
             Next
@@ -43,9 +43,9 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub OnSaveClicked(sender As Object, e As ItemClickEventArgs)
         Try
 
-            GetFifthButton().Enabled = False
-            GetSecondaryGridView().CloseEditor()
-            If GetSecondaryGridView().UpdateCurrentRow Then
+            FifthButton.Enabled = False
+            _gridView2.CloseEditor()
+            If _gridView2.UpdateCurrentRow Then
                 If SaveRecord() Then
                     _hiddenColumns.Clear() : TableLoader.ScriptTable.Clear()
                     If Not CanSave Then
@@ -60,14 +60,14 @@ Partial Public NotInheritable Class RecordEditForm2
                     _isSaved = False
                     _isModified = False
                     LoadRates()
-                    LicenseManager.UpdateUsageDate(GetDateEditor().DateTime)
+                    LicenseManager.UpdateUsageDate(DateEditor.DateTime)
                     If ServiceRegistry.GetSlot13() IsNot Nothing Then
                         Call ServiceRegistry.GetSlot13().ReloadClick(Nothing, Nothing)
                         If _linkedView IsNot Nothing Then UpdateCounters()
                     End If
-                    OriginalId = CInt(GetFirstLookUp().EditValue)
+                    OriginalId = CInt(FirstLookUp.EditValue)
                     If _autoSave Then
-                        StartNewRecord(Nothing, Nothing)
+                        NewRecordClick(Nothing, Nothing)
                     Else
                         _isLocked = False
                     End If
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Siguro eshte pare gabim, detaje : " & ex.Message.ToString, 10000)
         Finally
-            GetFifthButton().Enabled = True
+            FifthButton.Enabled = True
         End Try
     End Sub
     Private Function IsRecordLimitReached() As Boolean
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 AppendAmountLines()
                 BuildPriceReport()
                 If _hiddenColumns.Count = 0 Then XtraMessageBox.Show(TranslationModule.Translate("Nuk jane bere ndryshimie qe te ruhen"), TranslationModule.Translate("Lidhje !"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return Nothing
-                If GetSecondTextBox2().Text.Length > 0 Then _hiddenColumns.Add("update dt_mafbi set te_rejat_tepricen=round(te_rejat_tepricen+" & GetSecondTextBox2().Text.Replace("'", "''") & "," & ")," & "nrpako=nrpako+" & MatchCount.ToString & ",lepo='" & GetSecondTextBox2().Text.Replace("'", "''") & "' where nrrendor=" & " and dt_mafibl_nrrendor=0")
+                If SecondTextBox2.Text.Length > 0 Then _hiddenColumns.Add("update dt_mafbi set te_rejat_tepricen=round(te_rejat_tepricen+" & SecondTextBox2.Text.Replace("'", "''") & "," & ")," & "nrpako=nrpako+" & MatchCount.ToString & ",lepo='" & SecondTextBox2.Text.Replace("'", "''") & "' where nrrendor=" & " and dt_mafibl_nrrendor=0")
                 If _additionalInfo.Length > 0 Then _hiddenColumns.Add("update dt_mafbi set valuta='" & _additionalInfo.ToString.Replace("'", "''") & "' where nrrendor=" & " and dt_mafibl_nrrendor=0")
 
                 If _includeExtras Then
@@ -174,20 +174,20 @@ Partial Public NotInheritable Class RecordEditForm2
                 End If
 
                 If FormLauncher.CodeChars(0) = "AUTOMATIC" And TableLoader.ScriptTable.Rows.Count > 0 Then
-                    result = DataAccess2.ExecuteSqlBatchFromTable(Me, _savedKey, _isLocked, _hiddenColumns, 0, TableLoader.ScriptTable, GetProgressBarItem(), TranslationModule.Translate("Procesi Rkthimi duhet te perfundoj pa pengesa !"), GetProgressRepository(), True)
+                    result = DataAccess2.ExecuteSqlBatchFromTable(Me, _savedKey, _isLocked, _hiddenColumns, 0, TableLoader.ScriptTable, _editItem1, TranslationModule.Translate("Procesi Rkthimi duhet te perfundoj pa pengesa !"), _progressRepository1, True)
                 Else
-                    result = DataAccess2.ExecuteSqlBatch(Me, _savedKey, _isLocked, _hiddenColumns, 0, GetProgressBarItem(), TranslationModule.Translate("Procesi Rkthimi duhet te perfundoj pa pengesa !"), GetProgressRepository(), True)
+                    result = DataAccess2.ExecuteSqlBatch(Me, _savedKey, _isLocked, _hiddenColumns, 0, _editItem1, TranslationModule.Translate("Procesi Rkthimi duhet te perfundoj pa pengesa !"), _progressRepository1, True)
                 End If
 
                 If result > 0 Then
                     _recordId = result
-                    Me.GetFirstTextBox().Text = result.ToString
-                    _amount6 = CDec(GetFifthTextEdit().EditValue)
-                    _amount7 = CDec(GetSixthTextEdit().EditValue)
+                    Me.FirstTextBox.Text = result.ToString
+                    _amount6 = CDec(FifthTextEdit.EditValue)
+                    _amount7 = CDec(SixthTextEdit.EditValue)
                     _isSaved = True
 
-                    If Not Me.GetSecondaryGridView().GridControl.DataSource Is Nothing Then
-                        _dataTable = Me.GetSecondaryGridView().GridControl.DataSource : _dataTable.AcceptChanges()
+                    If Not Me._gridView2.GridControl.DataSource Is Nothing Then
+                        _dataTable = Me._gridView2.GridControl.DataSource : _dataTable.AcceptChanges()
                     End If
 
                     _parameters.Clear()
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     _pendingNotes.Clear() : _isLocked = False
                     ApplyActiveFilter()
                     ConfigureSourceEdit(False)
-                    Me.GetFifthButton().Caption = TranslationModule.Translate("Perditso Dokument")
+                    Me.FifthButton.Caption = TranslationModule.Translate("Perditso Dokument")
                     Text = TranslationModule.Translate("Kthimi nga prodhimi me nr :") & "" & _recordId.ToString & " !"
                     _isInitialized = False : BindDetails(False)
                     _isInitialized = True : UpdateBarVisibility()
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     _hiddenColumns.Add("update dt_mafbi set mag_link=-1 where mag_link=" & _recordId.ToString & " and ndryshim=")
                 End If
 
-                _savedKey = CStr(DataAccess2.BuildEditSql(Me, _formTitle, _activeFilter, _currentRecord, _bindingControls, _recordId, _filterFields, _filterValues, String.Empty, False, String.Empty))
+                _savedKey = CStr(DataAccess2.BuildUpdateSql(Me, _formTitle, _activeFilter, _currentRecord, _bindingControls, _recordId, _filterFields, _filterValues, String.Empty, False, String.Empty))
 
                 _hiddenColumns.Add(_savedKey)
 
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 AppendAmountLines()
 
 
-                If Not ValidateChanges() Then XtraMessageBox.Show(TranslationModule.Translate("Perputhje ne Baze."), TranslationModule.Translate("Lidhje !"), MessageBoxButtons.OK, MessageBoxIcon.Information) : Return False
+                If Not HasUnsavedChanges() Then XtraMessageBox.Show(TranslationModule.Translate("Perputhje ne Baze."), TranslationModule.Translate("Lidhje !"), MessageBoxButtons.OK, MessageBoxIcon.Information) : Return False
 
                 Dim ms As String
                 ms = BuildPriceReport()
@@ -269,9 +269,9 @@ Partial Public NotInheritable Class RecordEditForm2
 
                 End If
 
-                If DataAccess2.RunScriptsWithProgressAndSql(Me, _hiddenColumns, 30, Nothing, 1, False, GetProgressBarItem(), TranslationModule.Translate("Procesi Rkthimi duhet te perfundoj pa pengesa !"), GetProgressRepository(), True, String.Empty) Then
-                    If Not Me.GetSecondaryGridView().GridControl.DataSource Is Nothing Then
-                        _dataTable = Me.GetSecondaryGridView().GridControl.DataSource : _dataTable.AcceptChanges()
+                If DataAccess2.RunScriptsWithProgressAndSql(Me, _hiddenColumns, 30, Nothing, 1, False, _editItem1, TranslationModule.Translate("Procesi Rkthimi duhet te perfundoj pa pengesa !"), _progressRepository1, True, String.Empty) Then
+                    If Not Me._gridView2.GridControl.DataSource Is Nothing Then
+                        _dataTable = Me._gridView2.GridControl.DataSource : _dataTable.AcceptChanges()
                     End If
                     ResetState()
                     BindDetails(False)
@@ -295,21 +295,21 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             Dim u As String
             Dim nic As Integer
-            Dim di_dt_mafbt As Integer = GetSecondaryGridView().DataRowCount
+            Dim di_dt_mafbt As Integer = _gridView2.DataRowCount
             If aa Then
                 Me._hiddenColumns.Clear() : TableLoader.ScriptTable.Clear()
             End If
             For i As Integer = 0 To di_dt_mafbt - 1
-                _currentRow = GetSecondaryGridView().GetDataRow(i)
+                _currentRow = _gridView2.GetDataRow(i)
                 Select Case _currentRow.RowState
                     Case DataRowState.Unchanged
                         If Not _isLocked Then Continue For
                 End Select
 
-                Dim dls_sasiaASDA As Integer = AppHelper.ToInt32Safe(GetSecondaryGridView().GetRowCellValue(i, GetSecondaryGridView().Columns.ColumnByFieldName(_keyField)))
+                Dim dls_sasiaASDA As Integer = AppHelper.ToInt32Safe(_gridView2.GetRowCellValue(i, _gridView2.Columns.ColumnByFieldName(_keyField)))
                 If _currentRow.RowState = DataRowState.Added Or _isLocked Or dls_sasiaASDA = 0 Then
-                    GridHelper.GetRowValuesByFields(GetSecondaryGridView(), i, _columnNames, _rowValues)
-                    _hiddenColumns.Add(GridHelper.BuildUpdateScript(GetSecondaryGridView(), _tableName, _keyField, _tableColumns, _columnNames, _rowValues, _columnTypes, _parameters, False))
+                    GridHelper.GetRowValuesByFields(_gridView2, i, _columnNames, _rowValues)
+                    _hiddenColumns.Add(GridHelper.BuildUpdateScript(_gridView2, _tableName, _keyField, _tableColumns, _columnNames, _rowValues, _columnTypes, _parameters, False))
                     If FormLauncher.CodeChars(0) = "AUTOMATIC" And _isLocked Then
                         For Each r As DataRow In TableLoader.LinkTable.Rows
                             If r("ser") = _currentRow("dmg") Then
@@ -330,8 +330,8 @@ Partial Public NotInheritable Class RecordEditForm2
                 Else
                     If _currentRow.RowState = DataRowState.Modified And _isLocked = False And dls_sasiaASDA > 0 Then
                         DataAccess2.FillListFromReader(_changedValues, _sourceQuery, _columnNames, _keyField, dls_sasiaASDA, String.Empty, 10)
-                        GridHelper.GetRowValuesByFields(GetSecondaryGridView(), i, _columnNames, _rowValues)
-                        _hiddenColumns.Add(GridHelper.BuildInsertScript(GetSecondaryGridView(), _tableName, _keyField, CInt(dls_sasiaASDA), _tableColumns, _columnNames, _changedValues, _rowValues, False))
+                        GridHelper.GetRowValuesByFields(_gridView2, i, _columnNames, _rowValues)
+                        _hiddenColumns.Add(GridHelper.BuildInsertScript(_gridView2, _tableName, _keyField, CInt(dls_sasiaASDA), _tableColumns, _columnNames, _changedValues, _rowValues, False))
                     End If
                 End If
             Next

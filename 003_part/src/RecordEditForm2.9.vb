@@ -13,7 +13,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Dim rowIndex, articleId As Integer
         Try
 
-            DataAccess.BaseUrl = CallerVerifier.GetString2(-1142689341) & GetFirstLookUp().EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
+            DataAccess.BaseUrl = CallerVerifier.GetString2(-1142689341) & FirstLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
             If DataAccess2.ExecuteScalarShort(DataAccess.BaseUrl) = 0 Then Exit Sub
 
             Dim articleIds As New List(Of Integer)
@@ -21,9 +21,9 @@ Partial Public NotInheritable Class RecordEditForm2
 
             ' Only positive codes are collected, so rows with an empty or non-numeric code are
             ' skipped.
-            lastRow = GetSecondaryGridView().DataRowCount - 1
+            lastRow = _gridView2.DataRowCount - 1
             For rowIndex = 0 To lastRow
-                articleId = AppHelper.ToInt32Safe(GetSecondaryGridView().GetRowCellValue(rowIndex, GetSecondaryGridView().Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))))
+                articleId = AppHelper.ToInt32Safe(_gridView2.GetRowCellValue(rowIndex, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))))
                 If articleId > 0 Then
                     articleIds.Add(articleId)
                 End If
@@ -68,17 +68,17 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim rowCount, articleId As Integer
             Dim supplierDiscount, margin, newPurchasePrice, storedPrice, salePrice, newVatPrice, newSalePrice, newVatSalePrice As Decimal
 
-            rowCount = GetSecondaryGridView().DataRowCount
+            rowCount = _gridView2.DataRowCount
             idList = String.Empty
 
             ' This first pass only collects ids, so the stored prices for every qualifying row
             ' come back in one query instead of one per row.
             For rowIndex = 0 To rowCount - 1
-                _currentRow = GetSecondaryGridView().GetDataRow(rowIndex)
+                _currentRow = _gridView2.GetDataRow(rowIndex)
                 ' In VB, Not applies to the comparison alone, so a row qualifies if it changed or
                 ' if _isLocked is set.
                 If Not _currentRow.RowState = DataRowState.Unchanged Or _isLocked Then
-                    articleId = AppHelper.ToInt32Safe(GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144315611)))
+                    articleId = AppHelper.ToInt32Safe(_gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144315611)))
                     If articleId > 0 Then
                         idList &= articleId.ToString & CallerVerifier.GetString2(-1144066343)
                     End If
@@ -97,31 +97,31 @@ Partial Public NotInheritable Class RecordEditForm2
             ' Rows.Find needs this key, and the main loop looks rows up by article id.
             priceTable.PrimaryKey = New DataColumn() {priceTable.Columns((CallerVerifier.GetString2(-1144101327)))}
 
-            GetProgressBarItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-            GetProgressBarRepository().Maximum = rowCount
-            GetProgressBarRepository().Minimum = 0
-            GetProgressBarRepository().PercentView = True
+            _editItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            _progressRepository1.Maximum = rowCount
+            _progressRepository1.Minimum = 0
+            _progressRepository1.PercentView = True
 
-            GetProgressBarItem().EditValue = 0
-            GetProgressBarItem().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142689153))
+            _editItem1.EditValue = 0
+            _editItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142689153))
 
             For rowIndex = 0 To rowCount - 1
 
-                GetProgressBarItem().EditValue = rowIndex
-                GetProgressBarItem().Refresh()
+                _editItem1.EditValue = rowIndex
+                _editItem1.Refresh()
                 ' Lets the progress bar repaint during a long loop.
                 Application.DoEvents()
 
-                _currentRow = GetSecondaryGridView().GetDataRow(rowIndex)
+                _currentRow = _gridView2.GetDataRow(rowIndex)
 
                 If Not _currentRow.RowState = DataRowState.Unchanged Or _isLocked Then
 
                     'Codice articolo
-                    articleId = AppHelper.ToInt32Safe(GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144315611)))
+                    articleId = AppHelper.ToInt32Safe(_gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144315611)))
                     'Prezzo acquisto
-                    gridPurchasePrice = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144212035)), 8)
+                    gridPurchasePrice = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144212035)), 8)
                     'Sconto fornitore
-                    supplierDiscount = AppHelper.ParseRoundedDecimal(GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123361)), 8)
+                    supplierDiscount = AppHelper.ParseRoundedDecimal(_gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123361)), 8)
 
                     ' And binds tighter than Or, so an added row passes whatever its id, while a
                     ' modified row also needs an id above zero.
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         priceRow = priceTable.Rows.Find(articleId)
 
                         If priceRow Is Nothing Then
-                            report += TranslationModule.Translate(CallerVerifier.GetString2(-1142689248)) & GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
+                            report += TranslationModule.Translate(CallerVerifier.GetString2(-1142689248)) & _gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
                             Continue For
                         End If
 
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class RecordEditForm2
                             ' A zero margin is only reported. The statement is still built, with
                             ' the sale price equal to the purchase price.
                             If margin = 0 Then
-                                report += TranslationModule.Translate(CallerVerifier.GetString2(-1142688826)) & GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
+                                report += TranslationModule.Translate(CallerVerifier.GetString2(-1142688826)) & _gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
                             End If
 
                             ' The stored price is kept only for the increase test below; from here
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class RecordEditForm2
                             If StatusCode = 1 Or StatusCode = 2 And gridPurchasePrice > storedPrice Then
 
                                 If priceRow(CallerVerifier.GetString2(-1142688885)) = 0 Then
-                                    report += TranslationModule.Translate(CallerVerifier.GetString2(-1142364080)) & GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
+                                    report += TranslationModule.Translate(CallerVerifier.GetString2(-1142364080)) & _gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
                                 Else
                                     ' Math.Round without a mode rounds midpoints to even, unlike
                                     ' the sale prices. For example 90 with a 5 surcharge gives
@@ -188,7 +188,7 @@ Partial Public NotInheritable Class RecordEditForm2
                                 End If
 
                                 If priceRow(CallerVerifier.GetString2(-1142688878)) = 0 Then
-                                    report += TranslationModule.Translate(CallerVerifier.GetString2(-1142363769)) & GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
+                                    report += TranslationModule.Translate(CallerVerifier.GetString2(-1142363769)) & _gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
                                 Else
                                     newVatPrice = Math.Round(purchasePrice + ((purchasePrice * priceRow(CallerVerifier.GetString2(-1142688878)) / 100)), FormLauncher.RoundingDigits)
                                     newVatSalePrice = Math.Round(newVatPrice + ((newVatPrice * margin / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
@@ -207,13 +207,13 @@ Partial Public NotInheritable Class RecordEditForm2
                         Catch ex As Exception
                             ' An error on one row is reported and its statement is not added; the
                             ' loop goes on.
-                            report += GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132) & ex.Message.ToString() & CallerVerifier.GetString2(-1144108132)
+                            report += _gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132) & ex.Message.ToString() & CallerVerifier.GetString2(-1144108132)
                         End Try
 
                     Else
                         ' Rows that fail the test above, including unchanged rows taken only
                         ' because of _isLocked, get the same message as a missing price row.
-                        report += TranslationModule.Translate(CallerVerifier.GetString2(-1142689248)) & GetSecondaryGridView().GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
+                        report += TranslationModule.Translate(CallerVerifier.GetString2(-1142689248)) & _gridView2.GetRowCellValue(rowIndex, CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1144108132)
                     End If
                 End If
 
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class RecordEditForm2
             Return String.Empty
         Finally
             ' Runs on both paths, so the bar is always hidden.
-            GetProgressBarItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            _editItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
 
             ' This also runs after an error, so a partial report can be shown even though the
             ' function returns empty.

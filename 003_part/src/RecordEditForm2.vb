@@ -201,8 +201,8 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' strings, 0 for numbers, False for flags. A DataView filters and sorts its table without
     ''' copying rows, so edits to the table show through the view.
     ''' </summary>
-    Dim _dataView1 As Data.DataView
-    Dim _dataView2 As Data.DataView
+    Dim _dataView1 As System.Data.DataView
+    Dim _dataView2 As System.Data.DataView
     Dim _stringValue1 As String
     Dim _number1 As Integer
     ''' <summary>
@@ -233,8 +233,8 @@ Partial Public NotInheritable Class RecordEditForm2
     Dim _flag5 As Boolean
     Dim _activeGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Dim IsReadOnly As Boolean
-    Dim _dataRow1 As Data.DataRow
-    Dim _dataRow2 As Data.DataRow
+    Dim _dataRow1 As System.Data.DataRow
+    Dim _dataRow2 As System.Data.DataRow
     Dim _stringValue7 As String
     Dim _columnLists As ProcessingState.ColumnLists
     Dim _stringValue8 As String

@@ -188,7 +188,7 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
 
             If FormLauncher.ActiveFilterCount > 0 And DataAccess.IsDirty And Not (Flag30 Or _isAdjustment) Then
-                If Not GridHelper.ValidateLookUpEdit(SecondLookUpEdit, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(SecondLookUpEdit, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("Please enter the required transaction change or alteration reason."), TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -222,12 +222,12 @@ Partial Public NotInheritable Class RecordEditForm5
                     XtraMessageBox.Show("Please select a valid posting account.", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
-                If GetSourceComboBox.Text.Length = 0 Then
+                If SourceComboBox.Text.Length = 0 Then
                     XtraMessageBox.Show("Please select a valid cost-center based on current system config requirement.", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    GetSourceComboBox.ShowPopup()
+                    SourceComboBox.ShowPopup()
                     Return False
                 End If
-                If LookupEditor01.GetColumnValue("EnforceLinkedRecC") = 19 And GetFilterTextEdit.Text.Length = 0 Then
+                If LookupEditor01.GetColumnValue("EnforceLinkedRecC") = 19 And FilterTextEdit.Text.Length = 0 Then
                     XtraMessageBox.Show("Please enter a valid external reference number before save. Reporting account requires proper external reference number entry for easy identification. Please enter properly.", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -240,18 +240,18 @@ Partial Public NotInheritable Class RecordEditForm5
                     End If
                 End If
 
-                If GetLoggingCheck.Checked And NegativeStockCheck.Checked Then
+                If LoggingCheck.Checked And NegativeStockCheck.Checked Then
                     XtraMessageBox.Show("Please select logic for the current transaction from the provided stock validation options(s).", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
             End If
 
             If {"EDO", "EDP"}.Contains(PlateNumber) Then
-                If Not GridHelper.ValidateLookUpEdit(GetLanguageLookUp, String.Empty, False, False) Then
+                If Not GridHelper.ValidateLookUpEdit(LanguageLookUp, String.Empty, False, False) Then
                     XtraMessageBox.Show("Please select a valid labour detail staff.", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
-                If GetLanguageLookUp.EditValue = 7 And String.IsNullOrEmpty(GetSearchTextEdit.Text) Then
+                If LanguageLookUp.EditValue = 7 And String.IsNullOrEmpty(SearchTextEdit.Text) Then
                     XtraMessageBox.Show("Please add a valid transaction detail required for your labor detail reported.", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -314,7 +314,7 @@ Partial Public NotInheritable Class RecordEditForm5
             If HasPendingChanges() Then
                 Select Case XtraMessageBox.Show(TranslationModule.Translate("Save changes made to transaction before adding new ?"), TranslationModule.Translate("Save changes ?"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2)
                     Case DialogResult.Yes
-                        OnOpenItemClickAsync(Nothing, Nothing)
+                        OnSaveItemClickAsync(Nothing, Nothing)
                     Case DialogResult.No
                     Case DialogResult.Cancel
                         Exit Sub

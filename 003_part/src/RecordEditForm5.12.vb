@@ -36,8 +36,8 @@ Partial Public NotInheritable Class RecordEditForm5
             ' Or evaluates both sides.
             If HasSelection = True Or PlateNumber = CallerVerifier.GetString2(-1144110219) Then
                 ' The combo is filled only when empty, so an existing entry is never overwritten.
-                If GetSourceComboBox.Text.Length = 0 Then
-                    GetSourceComboBox.Text = AppHelper.ToStringOrEmpty(InvoiceModels.Status.VehicleNumber)
+                If SourceComboBox.Text.Length = 0 Then
+                    SourceComboBox.Text = AppHelper.ToStringOrEmpty(InvoiceModels.Status.VehicleNumber)
                 End If
 
             End If

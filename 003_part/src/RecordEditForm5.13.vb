@@ -147,7 +147,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     If sqlReader.HasRows Then
                         sqlReader.Read()
                         stokGrubu = sqlReader.Item(CallerVerifier.GetString2(-1144858664))
-                        stokAltGrubu = sqlReader.Item(CallerVerifier.GetString2(-1143015324))
+                        CardId = sqlReader.Item(CallerVerifier.GetString2(-1143015324))
                         stokVaryantVar = sqlReader.Item(CallerVerifier.GetString2(-1144901792))
                         stokTuru = sqlReader.Item(CallerVerifier.GetString2(-1143015307))
                         stokVaryantId = sqlReader.Item(CallerVerifier.GetString2(-1143015355))
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         '--Bilgiler Dolduruluyor--
                         oleReader.Read()
                         stokGrubu = oleReader.Item(CallerVerifier.GetString2(-1144858664))
-                        stokAltGrubu = oleReader.Item(CallerVerifier.GetString2(-1143015324))
+                        CardId = oleReader.Item(CallerVerifier.GetString2(-1143015324))
                         stokVaryantVar = oleReader.Item(CallerVerifier.GetString2(-1144901792))
                         stokTuru = oleReader.Item(CallerVerifier.GetString2(-1143015307))
                         stokVaryantId = oleReader.Item(CallerVerifier.GetString2(-1143015355))
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' nothing from the previous category stays active.
                 urunTipi = 0
                 DocumentName = String.Empty
-                stokAltGrubu = 0
+                CardId = 0
                 NinthBarButton2.Enabled = False
                 stokKullaniciVar = False
                 stokSeriVar = False
@@ -406,11 +406,11 @@ Partial Public NotInheritable Class RecordEditForm5
             ' This runs on every exit, including the Exit Sub after a missing row and any
             ' exception. The switch is visible and checked only when Number08 is nonzero.
             If Number08 = 0 Then
-                GetAutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetAutoSaveSwitch.Checked = False
+                AutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                AutoSaveSwitch.Checked = False
             Else
-                GetAutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                GetAutoSaveSwitch.Checked = True
+                AutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                AutoSaveSwitch.Checked = True
             End If
             RefreshColumnCaptions()
         End Try

@@ -77,7 +77,7 @@ Partial Public NotInheritable Class RecordEditForm5
             StatusLookUp.Enabled = isEnabled
             TextEditor01.Enabled = isEnabled
             DescriptionEdit.Enabled = isEnabled
-            GetClearButton.Enabled = isEnabled
+            ClearButton.Enabled = isEnabled
         Catch ex As Exception
         End Try
     End Sub
@@ -87,11 +87,11 @@ Partial Public NotInheritable Class RecordEditForm5
             RegionLookUp.Enabled = isEnabled
             EmailTextEdit.Enabled = isEnabled
             BrowseButton.Enabled = isEnabled
-            GetBrowseButton.Enabled = isEnabled
+            BrowseButton.Enabled = isEnabled
             StatusLookUp.Enabled = isEnabled
             TextEditor01.Enabled = isEnabled
             DescriptionEdit.Enabled = isEnabled
-            GetClearButton.Enabled = isEnabled
+            ClearButton.Enabled = isEnabled
         Catch ex As Exception
         End Try
     End Sub
@@ -102,8 +102,8 @@ Partial Public NotInheritable Class RecordEditForm5
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             Select Case answer
                 Case Windows.Forms.DialogResult.Yes
-                    If Not ValidateBeforeSave() Then Return False
-                    OnOpenItemClickAsync(Nothing, Nothing)
+                    If Not ValidateTransaction() Then Return False
+                    OnSaveItemClickAsync(Nothing, Nothing)
                     Return True
                 Case Windows.Forms.DialogResult.No
                     Return True

@@ -27,11 +27,11 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
 
             If e.KeyCode = Keys.F5 Then
-                OnNewRecordItemClick(Nothing, Nothing)
+                OnNewItemClick(Nothing, Nothing)
             End If
 
             If e.KeyCode = Keys.F6 Then
-                OnOpenItemClickAsync(Nothing, Nothing)
+                OnSaveItemClickAsync(Nothing, Nothing)
             End If
 
             If e.KeyCode = Keys.F7 Then
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     Me.RunReportWithSplash()
                 End If
             ElseIf e.KeyCode = Keys.C And e.Alt And e.Shift Then
-                Call GridHelper.SetColumnsVisibility(GetMainGridView(), True, False, True)
+                Call GridHelper.SetColumnsVisibility(MainGridView, True, False, True)
             ElseIf e.KeyCode = Keys.O And e.Control Then
                 OpenRecordForm(Nothing, Nothing)
             ElseIf e.KeyCode = Keys.I And e.Alt And e.Shift Then
@@ -138,14 +138,14 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Sub ConfirmSaveCurrent(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Async Sub ConfirmSaveCurrent(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
             NinthBarButton2().Enabled = False
             If HasPendingChanges() Then
                 Dim answer As Integer = CInt(XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144832530)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2))
                 If answer = 6 Then
-                    If Not SaveRecord() Then Exit Sub
-                    OnOpenItemClickAsync(Nothing, Nothing)
+                    If Not Await SaveRecordAsync() Then Exit Sub
+                    OnSaveItemClickAsync(Nothing, Nothing)
                     If FormLauncher.StatusFlag = 3 Then OpenLinkedRecord2(Nothing, Nothing)
                 ElseIf answer = 7 Then
                     Exit Sub
@@ -238,8 +238,8 @@ Partial Public NotInheritable Class RecordEditForm5
                             Me.CategoryName = String.Empty
                             Me.ItemFlag1 = False
                             Me.ItemFlag2 = True
-                            GetLookUp1().Properties.DataSource = Nothing
-                            GetLookUp2().Properties.DataSource = Nothing
+                            LookUp1.Properties.DataSource = Nothing
+                            LookUp2.Properties.DataSource = Nothing
                             CategoryLookUp().EditValue = DBNull.Value
                             Me.DocumentKind = 0
                             Me.Amount17 = 0
@@ -302,8 +302,8 @@ Partial Public NotInheritable Class RecordEditForm5
                             Me.CategoryName = String.Empty
                             Me.ItemFlag1 = False
                             Me.ItemFlag2 = True
-                            GetLookUp1().Properties.DataSource = Nothing
-                            GetLookUp2().Properties.DataSource = Nothing
+                            LookUp1.Properties.DataSource = Nothing
+                            LookUp2.Properties.DataSource = Nothing
                             CategoryLookUp().EditValue = DBNull.Value
                             Me.DocumentKind = 0
                             Me.Amount17 = 0
@@ -355,8 +355,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 Me.ItemFlag2 = True
                 Me._defaultAmount = 0
                 Me.Flag27 = False
-                GetLookUp1().Properties.DataSource = Nothing
-                GetLookUp2().Properties.DataSource = Nothing
+                LookUp1.Properties.DataSource = Nothing
+                LookUp2.Properties.DataSource = Nothing
                 Me.ClearTextFields()
             End If
         Catch ex As Exception
@@ -387,10 +387,10 @@ Partial Public NotInheritable Class RecordEditForm5
                 Call Me.OnRefreshClick(Nothing, Nothing)
             End If
 
-            GetLookUp1().Tag = CallerVerifier.GetString2(-1142768550) & ProductSearchLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144906902), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1142768249)
-            Call GridHelper.BindLookUpFromFile(GetLookUp1(), CStr(GetLookUp1().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), CallerVerifier.GetString2(-1144211503), False, 12)
-            GetLookUp2().Tag = CallerVerifier.GetString2(-1142768262) & ProductSearchLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144906586), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1142768249)
-            Call GridHelper.BindLookUpFromFile(GetLookUp2(), CStr(GetLookUp2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), CallerVerifier.GetString2(-1144211503), False, 12)
+            LookUp1.Tag = CallerVerifier.GetString2(-1142768550) & ProductSearchLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144906902), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1142768249)
+            Call GridHelper.BindLookUpFromFile(LookUp1, CStr(LookUp1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), CallerVerifier.GetString2(-1144211503), False, 12)
+            LookUp2.Tag = CallerVerifier.GetString2(-1142768262) & ProductSearchLookUp().EditValue.ToString & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144906586), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1142768249)
+            Call GridHelper.BindLookUpFromFile(LookUp2, CStr(LookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), CallerVerifier.GetString2(-1144211503), False, 12)
         Catch
         End Try
     End Sub

@@ -227,8 +227,8 @@ Partial Public NotInheritable Class RecordEditForm5
                             ' Without a product group code, tmpx0 stays 0 and the item's own
                             ' values fill the line.
                             Dim tmpx0 As Integer = 0
-                            If Me._productGroupCode <> String.Empty Then
-                                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142783417) & prmItem.ToString & CallerVerifier.GetString2(-1143026764) & Me._productGroupCode & CallerVerifier.GetString2(-1144101318)
+                            If Me._findFilterText <> String.Empty Then
+                                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142783417) & prmItem.ToString & CallerVerifier.GetString2(-1143026764) & Me._findFilterText & CallerVerifier.GetString2(-1144101318)
                                 tmpx0 = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                             End If
 
@@ -386,44 +386,44 @@ Partial Public NotInheritable Class RecordEditForm5
                         Else
                             ' Price lists are consulted only when there is a document name or the
                             ' busy flag is set, totals are shown, the line count is positive and
-                            ' _usePriceList is set. Otherwise both outputs are zeroed so that one
+                            ' ReadAmountsEnabled is set. Otherwise both outputs are zeroed so that one
                             ' of the other branches below applies.
-                            If (Me.DocumentName.Length > 0 Or FormLauncher.IsBusy) And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And Me._usePriceList Then
+                            If (Me.DocumentName.Length > 0 Or FormLauncher.IsBusy) And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And Me.ReadAmountsEnabled Then
                                 If GridHelper.ValidateSearchLookUpEdit(Me.ProductSearchLookUp, String.Empty, False, False) Then
                                     Me.Number14 = CType(Me.ProductSearchLookUp.EditValue, Integer)
                                 Else
                                     Me.Number14 = 0
                                 End If
                                 If DataAccess.IsDirty Then
-                                    Call ExportHelper.ReadAmounts(prmItem, Me.Number14, FormLauncher.LineCount, Me._listPrice, Me.Amount18, Me.StartDateEdit.DateTime, CType(Nothing, SqlCommand), CType(Nothing, MemoEdit))
+                                    Call ExportHelper.ReadAmounts(prmItem, Me.Number14, FormLauncher.LineCount, Me._supplyPrice, Me.Amount18, Me.StartDateEdit.DateTime, CType(Nothing, SqlCommand), CType(Nothing, MemoEdit))
                                 Else
-                                    Call ExportHelper.ReadAmounts(prmItem, Me.Number14, FormLauncher.LineCount, Me._listPrice, Me.Amount18, Me.StartDateEdit.DateTime, CType(Nothing, OleDbCommand), CType(Nothing, MemoEdit))
+                                    Call ExportHelper.ReadAmounts(prmItem, Me.Number14, FormLauncher.LineCount, Me._supplyPrice, Me.Amount18, Me.StartDateEdit.DateTime, CType(Nothing, OleDbCommand), CType(Nothing, MemoEdit))
                                 End If
                             Else
-                                Me._listPrice = 0
+                                Me._supplyPrice = 0
                                 Me.Amount18 = 0
                             End If
 
-                            If Me.DocumentName.Length > 0 And Me._listPrice = 0 And Me.Amount18 = 0 Then
+                            If Me.DocumentName.Length > 0 And Me._supplyPrice = 0 And Me.Amount18 = 0 Then
                                 Dim TmpSignn As Short = 1
-                                ' The price is negated for item Number07 while _returnCount is
+                                ' The price is negated for item Number07 while _reversalMode is
                                 ' positive. For example, MsPriceN 5.00 is written as -5.00.
-                                If Me._returnCount > 0 And prmItem = Me.Number07 Then
+                                If Me._reversalMode > 0 And prmItem = Me.Number07 Then
                                     TmpSignn = -1
                                 End If
                                 Me.Flag20 = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(MsPriceN * TmpSignn, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
-                            ElseIf (Me.DocumentName.Length > 0 Or FormLauncher.IsBusy) And (Me._listPrice > 0 Or Me.Amount18 > 0) Then
-                                If Not Me._keepPrice Then
+                            ElseIf (Me.DocumentName.Length > 0 Or FormLauncher.IsBusy) And (Me._supplyPrice > 0 Or Me.Amount18 > 0) Then
+                                If Not Me.KeepOriginalPrice Then
                                     Me.Flag20 = True
-                                    BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(Me._listPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                                    BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(Me._supplyPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                                 Else
                                     Me.Flag20 = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(MsPriceN, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                                 End If
                                 Me.Flag20 = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), Me.Amount18)
-                                Dim fpaKind7 As String = ExportHelper.BuildReportSql(prmItem, Me.Number14, FormLauncher.LineCount, Me._keepPrice, Me.StartDateEdit.DateTime)
+                                Dim fpaKind7 As String = ExportHelper.BuildReportSql(prmItem, Me.Number14, FormLauncher.LineCount, Me.KeepOriginalPrice, Me.StartDateEdit.DateTime)
                                 ' An empty result leaves the code already on the line.
                                 If fpaKind7 <> String.Empty Then
                                     Me.Flag20 = True
@@ -431,8 +431,8 @@ Partial Public NotInheritable Class RecordEditForm5
                                 End If
 
                             Else
-                                ' With _keepPrice, the price cell keeps whatever it held before.
-                                If Not Me._keepPrice Then
+                                ' With KeepOriginalPrice, the price cell keeps whatever it held before.
+                                If Not Me.KeepOriginalPrice Then
                                     Me.Flag20 = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
                                 End If
@@ -551,7 +551,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     If FormLauncher.CodeChars(0) = CallerVerifier.GetString2(-1144101506) Then
 
                         Me.EditRow(e.RowHandle)
-                        If Me._autoCloseMode <> 0 Then
+                        If Me.CardId <> 0 Then
                             If Me._isNewRecord2 Then Me.OpenRowEditor(e.RowHandle)
                         End If
 

@@ -88,6 +88,17 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Numbers3 As List(Of Integer) = New List(Of Integer)()
     Public HasSelection As Boolean = False
     Private State01 As PaymentGateway2.AccountingSummary = New PaymentGateway2.AccountingSummary()
+    ' State that the line, save and payment code reads and no piece declared.
+    Private _priceMode As Integer = 0
+    Private _useBoxQuantity As Boolean = False
+    Private _pendingChanges As Boolean = False
+    Private _lineCount As Integer = 0
+    Private _limitBySeries As Boolean = False
+    Private _invoiceCode As String = String.Empty
+    Private _countInvoices As Boolean = False
+    Private ExtraFilter As String = String.Empty
+    Private UseSelectedRows As Boolean = False
+    Private PaymentMode As Integer = 0
 
     ''' <summary>
     ''' Only stores the caller's options and builds captions; nothing is loaded here.
@@ -267,6 +278,90 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem01})
         Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.HistoryTabPage, Me.MainTabPage})
         Me.BarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.MainBar, Me.SecondBar})
+        Me.MainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.DetailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LinesGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.ItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridViewOrder = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.CardGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.ViewChiTiet = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.grid_Kalemler_View = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.BandedGridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LinesView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.TotalsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.AutoSaveSwitch = New DevExpress.XtraBars.BarToggleSwitchItem()
+        Me.SecondMenuBarItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.ExtraBarItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.DetailViewCheckItem = New DevExpress.XtraBars.BarCheckItem()
+        Me.TotalCountItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.OverviewItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.ThirdCountItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.LastCountItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.IdTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraInfoEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ChoiceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraTextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraTextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraTextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.txtDescriptionJob = New DevExpress.XtraEditors.TextEdit()
+        Me.CountryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ProfileLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SearchSelector02 = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.ThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LanguageLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TextEditor06 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEditor07 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEditor08 = New DevExpress.XtraEditors.TextEdit()
+        Me.LookUpEditor03 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ReferenceLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CustomerCodeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.LookUp1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLabel4 = New DevExpress.XtraEditors.LabelControl()
+        Me.ClearButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.DescriptionTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ShortTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ClassTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ItemIdTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DescriptionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.NrDoc = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TotalTva = New DevExpress.XtraEditors.TextEdit()
+        Me.DataIesire = New DevExpress.XtraEditors.TextEdit()
+        Me.Responsabil = New DevExpress.XtraEditors.TextEdit()
+        Me.CodObiectiv = New DevExpress.XtraEditors.TextEdit()
+        Me.PrefixLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SalesPersonLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LoggingCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.NegativeStockCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.TransactionNoTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.InfoTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DetailLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.FieldTextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.FieldTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.FieldTextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.FieldTextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.SizeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.VolumeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PackageTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OriginTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ModelTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.VolumeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ObservationTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirdLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RecordNumberEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.MainLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.PercentTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.HeaderTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DeliveryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextBox3 = New DevExpress.XtraEditors.TextEdit()
+        Me.ActiveCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.TrackingCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.MainCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DetailTextEdit = New DevExpress.XtraEditors.TextEdit()
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.AutoScroll = True
@@ -285,6 +380,31 @@ Partial Public NotInheritable Class RecordEditForm5
             Me.NameTextEdit2, Me.CategoryLookUp2, Me.PriceTextEdit, Me.QuantityTextEdit3, Me.UnitTextEdit, Me.SupplierTextEdit,
             Me.NotesLabel, Me.NotesGroup, Me.DateTextEdit, Me.LocationTextEdit, Me.OwnerTextEdit, Me.ContactTextEdit2,
             Me.EmailTextEdit3, Me.PhoneTextEdit, Me.RegionLookUp, Me.ProductSearchLookUp})
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.IdTextEdit, Me.ExtraInfoEdit, Me.ChoiceTextEdit, Me.ExtraTextEdit1, Me.ExtraTextEdit2, Me.ExtraTextEdit3,
+            Me.ExtraTextEdit4, Me.txtDescriptionJob, Me.CountryLookUp, Me.ProfileLookUp, Me.SearchSelector02, Me.ThemeLookUp,
+            Me.LanguageLookUp, Me.TextEditor06, Me.TextEditor07, Me.TextEditor08, Me.LookUpEditor03, Me.ReferenceLookUp,
+            Me.CustomerCodeLabel, Me.LookUp1, Me.LookUp2, Me.GetLabel4, Me.ClearButton, Me.DescriptionTextEdit,
+            Me.ShortTextEdit, Me.ClassTextEdit, Me.ItemIdTextEdit, Me.OptionEdit, Me.GroupLookUp, Me.DescriptionEdit,
+            Me.NrDoc, Me.TotalTva, Me.DataIesire, Me.Responsabil, Me.CodObiectiv, Me.PrefixLookUp,
+            Me.SalesPersonLookUp, Me.LoggingCheck, Me.NegativeStockCheck, Me.TransactionNoTextEdit, Me.InfoTextEdit, Me.DetailLookUp,
+            Me.FieldTextEdit1, Me.FieldTextEdit2, Me.FieldTextEdit3, Me.FieldTextEdit4, Me.SizeTextEdit, Me.VolumeEdit,
+            Me.PackageTextEdit, Me.OriginTextEdit, Me.ModelTextEdit, Me.VolumeTextEdit, Me.ObservationTextEdit, Me.ThirdLookUp,
+            Me.RecordNumberEdit, Me.MainLookUp, Me.PercentTextEdit, Me.HeaderTextEdit, Me.DeliveryLookUp, Me.GetTextBox3,
+            Me.ActiveCheckEdit, Me.TrackingCheck, Me.MainCodeTextEdit, Me.DetailTextEdit})
+        Me.MainGrid.MainView = Me.MainGridView
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.DetailGridView})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.LinesGridView})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.ItemsGridView})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.GridViewOrder})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.CardGridView})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.GridView1})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.ViewChiTiet})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.grid_Kalemler_View})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.BandedGridView1})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.LinesView})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.TotalsGridView})
+        Me.BarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.AutoSaveSwitch, Me.SecondMenuBarItem, Me.ExtraBarItem, Me.DetailViewCheckItem, Me.TotalCountItem, Me.OverviewItem, Me.ThirdCountItem, Me.LastCountItem})
+        Me.MainBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.AutoSaveSwitch, Me.SecondMenuBarItem, Me.ExtraBarItem, Me.DetailViewCheckItem, Me.TotalCountItem, Me.OverviewItem, Me.ThirdCountItem, Me.LastCountItem})
         Me.Controls.Add(layout)
         Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
         Me.BarManager.DockControls.Add(Me.TopDock)

@@ -182,9 +182,9 @@ Partial Public NotInheritable Class RecordEditForm5
             newlist.Add(IIf(GridHelper.ValidateLookUpEdit(BillingLookUp, String.Empty, False, False), BillingLookUp.EditValue, String.Empty))
             newlist.Add(IIf(GridHelper.ValidateLookUpEdit(GroupLookUp, String.Empty, False, False), GroupLookUp.EditValue, String.Empty))
             newlist.Add(IIf(GridHelper.ValidateLookUpEdit(LookupEditor01, String.Empty, False, False), LookupEditor01.EditValue, String.Empty))
-            newlist.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUp1, String.Empty, False, False), GetLookUp1.EditValue, String.Empty))
-            newlist.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUp2, String.Empty, False, False), GetLookUp2.EditValue, String.Empty))
-            newlist.Add(IIf(GridHelper.ValidateLookUpEdit(GetProfileLookUp, String.Empty, False, False), GetProfileLookUp.EditValue, String.Empty))
+            newlist.Add(IIf(GridHelper.ValidateLookUpEdit(LookUp1, String.Empty, False, False), LookUp1.EditValue, String.Empty))
+            newlist.Add(IIf(GridHelper.ValidateLookUpEdit(LookUp2, String.Empty, False, False), LookUp2.EditValue, String.Empty))
+            newlist.Add(IIf(GridHelper.ValidateLookUpEdit(ProfileLookUp, String.Empty, False, False), ProfileLookUp.EditValue, String.Empty))
 
             Dim Listaboza As New List(Of String)
             For I As Integer = 0 To DetailGridView.DataRowCount - 1
@@ -233,9 +233,9 @@ Partial Public NotInheritable Class RecordEditForm5
             _isDirty = True
             If GridHelper.ValidateLookUpEdit(RegionLookUp, String.Empty, False, False) Then
                 If Convert.ToDecimal(EmailTextEdit.Text) = 0 Then ApplyRoundingToEdit(Nothing, Nothing)
-                UpdateButtonEnabled(RegionLookUp, GetBrowseButton)
+                UpdateButtonEnabled(RegionLookUp, BrowseButton)
             Else
-                GetBrowseButton.Enabled = False
+                BrowseButton.Enabled = False
                 RecalculateAmounts()
             End If
         Catch
@@ -259,9 +259,9 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub OnLookUpChanged(ByVal sender As System.Object, ByVal e As EventArgs)
         _isDirty = True
         If GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, False) Then
-            UpdateButtonEnabled(StatusLookUp, GetClearButton)
+            UpdateButtonEnabled(StatusLookUp, ClearButton)
         Else
-            GetClearButton.Enabled = False
+            ClearButton.Enabled = False
         End If
         RecalculateAmounts()
     End Sub

@@ -227,7 +227,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
 
     Private Sub OnRefreshClick2(ByVal sender As Object, ByVal e As System.EventArgs)
-        OnOpenItemClickAsync(Nothing, Nothing)
+        OnSaveItemClickAsync(Nothing, Nothing)
     End Sub
 
     Private Sub OnShowSummaryClick(ByVal sender As Object, ByVal e As System.EventArgs)

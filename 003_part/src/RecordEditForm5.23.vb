@@ -106,9 +106,9 @@ Partial Public NotInheritable Class RecordEditForm5
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(BillingLookUp, String.Empty, False, False), BillingLookUp.EditValue, String.Empty))
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(ShippingLookUp, String.Empty, False, False), ShippingLookUp.EditValue, String.Empty))
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(LookupEditor01, String.Empty, False, False), LookupEditor01.EditValue, String.Empty))
-            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUp1, String.Empty, False, False), GetLookUp1.EditValue, String.Empty))
-            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUp2, String.Empty, False, False), GetLookUp2.EditValue, String.Empty))
-            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(GetProfileLookUp, String.Empty, False, False), GetProfileLookUp.EditValue, String.Empty))
+            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(LookUp1, String.Empty, False, False), LookUp1.EditValue, String.Empty))
+            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(LookUp2, String.Empty, False, False), LookUp2.EditValue, String.Empty))
+            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(ProfileLookUp, String.Empty, False, False), ProfileLookUp.EditValue, String.Empty))
 
             Dim i As Integer
             Dim cels As New List(Of String)

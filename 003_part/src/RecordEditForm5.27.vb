@@ -64,16 +64,16 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
     ''' <summary>
     ''' Pending changes get a Yes/No/Cancel prompt that defaults to the second button (No). No and
-    ''' Cancel both leave without doing anything else. Yes runs OnOpenItemClickAsync only after a
+    ''' Cancel both leave without doing anything else. Yes runs OnSaveItemClickAsync only after a
     ''' successful save.
     ''' </summary>
-    Private Sub ConfirmAndSave(sender As Object, e As ItemClickEventArgs)
+    Private Async Sub ConfirmAndSave(sender As Object, e As ItemClickEventArgs)
         Try
             If HasPendingChanges() = True Then
                 Select Case XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144832530)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                     Case DialogResult.Yes
-                        If SaveChanges() = True Then
-                            OnOpenItemClickAsync(Nothing, Nothing)
+                        If Await SaveRecordAsync() = True Then
+                            OnSaveItemClickAsync(Nothing, Nothing)
                             ' The same StatusFlag = 3 check follows both the save path and the
                             ' print path.
                             If FormLauncher.StatusFlag = 3 Then
@@ -294,10 +294,10 @@ Partial Public NotInheritable Class RecordEditForm5
         _isDirty = True
     End Sub
     Private Sub ShowHelp(sender As Object, e As EventArgs)
-        DataAccess2.OpenComboChildForm(Me, CallerVerifier.GetString2(-1144699203), CallerVerifier.GetString2(-1144475789), CallerVerifier.GetString2(-1144699272), CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144101506), GetSourceComboBox, 450, 600, 53)
+        DataAccess2.OpenComboChildForm(Me, CallerVerifier.GetString2(-1144699203), CallerVerifier.GetString2(-1144475789), CallerVerifier.GetString2(-1144699272), CallerVerifier.GetString2(-1144475816), CallerVerifier.GetString2(-1144101506), SourceComboBox, 450, 600, 53)
     End Sub
     Private Sub ShowNotice(sender As Object, e As EventArgs)
-        GridHelper.FillComboBoxFromCode(GetSourceComboBox, CallerVerifier.GetString2(-1144475789), CallerVerifier.GetString2(-1144699272), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144101506))
+        GridHelper.FillComboBoxFromCode(SourceComboBox, CallerVerifier.GetString2(-1144475789), CallerVerifier.GetString2(-1144699272), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144101506))
     End Sub
     Private Sub MarkDirtyOnNoteChange(sender As Object, e As EventArgs)
         _isDirty = True
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' Unless skipSaveCheck is set, pending changes are saved first, and a failed save stops here
     ''' with a warning.
     ''' </summary>
-    Private Sub OpenInvoiceEntry(sender As Object, e As EventArgs, skipSaveCheck As Boolean)
+    Private Async Sub OpenInvoiceEntry(sender As Object, e As EventArgs, skipSaveCheck As Boolean)
         Try
             If _selectedId = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142724803)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
             If skipSaveCheck = False Then
                 If HasPendingChanges() = True Then
-                    If SaveChanges() = False Then
+                    If Await SaveRecordAsync() = False Then
                         XtraMessageBox.Show(CallerVerifier.GetString2(-1142724803), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
@@ -368,7 +368,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Sub OpenLineEntry(sender As Object, e As EventArgs, skipSaveCheck As Boolean)
+    Private Async Sub OpenLineEntry(sender As Object, e As EventArgs, skipSaveCheck As Boolean)
 
         Try
             If _selectedId = 0 Then
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
             If skipSaveCheck = False Then
                 If HasPendingChanges() = True Then
-                    If SaveChanges() = False Then
+                    If Await SaveRecordAsync() = False Then
                         XtraMessageBox.Show(CallerVerifier.GetString2(-1142724803), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
     Private Sub StampCurrentDate(sender As Object, e As EventArgs)
         ' Now holds the time of day too, not only the date.
-        GetStartTimeEdit.EditValue = Now
+        StartTimeEdit.EditValue = Now
     End Sub
     Private Sub RefreshLinesFromEvent(sender As Object, e As EventArgs)
         CalculateDiscount(Nothing, Nothing)

@@ -49,8 +49,8 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
     Private Sub UpdateClock(sender As Object, e As EventArgs)
 
-        GetStartDateEdit.DateTime = Now
-        GetStartTimeEdit.Time = Now
+        StartDateEdit.DateTime = Now
+        StartTimeEdit.Time = Now
     End Sub
     ''' <summary>
     ''' After the selection is cleared, only rows whose stored defaults have no CPV end up selected.

@@ -6,7 +6,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Async Function SaveRecordAsync() As Task(Of Boolean)
         Try
             If Not DataAccess2.CheckNotLocked() Then Return False
-            If Not ValidateForm() Then Return False
+            If Not ValidateTransaction() Then Return False
             ' This runs before any permission or limit check, so it happens even when the save is
             ' refused later.
             SaveFormToJson()
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class RecordEditForm5
                             Dim Counter As Integer = AppHelper.ParseIntOrZero(RegionLookUp.GetColumnValue(CallerVerifier.GetString2(-1143046872)))
                             ' The first charge passes 1 and the second passes 2 in the tenth
                             ' argument. The last argument is True only when Counter is 8.
-                            HasOverride = Await PaymentGateway2.ChargePaymentAsync(_selectedId, CInt(RegionLookUp.EditValue), MethodCode, True, 0, RowIndex, 0, 0, True, 1, _selectedId, String.Empty, Me, Nothing, Nothing, Nothing, Nothing, Nothing, Label, 0, CBool(IIf(Counter = 8, True, False)))
+                            HasOverride = Await PaymentGateway2.ProcessPaymentAsync(_selectedId, CInt(RegionLookUp.EditValue), MethodCode, True, 0, RowIndex, 0, 0, True, 1, _selectedId, String.Empty, Me, Nothing, Nothing, Nothing, Nothing, Nothing, Label, 0, CBool(IIf(Counter = 8, True, False)))
                             If HasOverride Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1143046899), 5000) Else GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143046416), 10000)
                         End If
                     Catch LoadError As Exception
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class RecordEditForm5
                                 StatusText = CodeTextEdit.Text & Format(Convert.ToInt32(NameTextEdit2.Text), CallerVerifier.GetString2(-1144824080))
                             End If
                             Dim [Step] As Integer = AppHelper.ParseIntOrZero(StatusLookUp.GetColumnValue(CallerVerifier.GetString2(-1143046872)))
-                            HasOverride = Await PaymentGateway2.ChargePaymentAsync(_selectedId, CInt(StatusLookUp.EditValue), LoopIndex, True, 0, Limit, 0, 0, True, 2, _selectedId, String.Empty, Me, Nothing, Nothing, Nothing, Nothing, Nothing, StatusText, 0, CBool(IIf([Step] = 8, True, False)))
+                            HasOverride = Await PaymentGateway2.ProcessPaymentAsync(_selectedId, CInt(StatusLookUp.EditValue), LoopIndex, True, 0, Limit, 0, 0, True, 2, _selectedId, String.Empty, Me, Nothing, Nothing, Nothing, Nothing, Nothing, StatusText, 0, CBool(IIf([Step] = 8, True, False)))
                             If HasOverride Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1143046519), 5000) Else GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143046532), 10000)
                         End If
                     Catch CaughtError As Exception
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         Number08 = 0
                         OpenLineEntry(Nothing, Nothing, True)
                     End If
-                    If GetAutoSaveSwitch.Checked Then
+                    If AutoSaveSwitch.Checked Then
                         If Number08 = 1 Then
                             OpenDocumentForm(Nothing, Nothing)
                         ElseIf (Number08 = 2 Or Number08 = 3) AndAlso (Not IsFlagged Or IsFlagged And HasOverride) Then
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     If Number11 <> CategoryLookUp2.EditValue Then SalesReports.ProcessIdRecord(Number11)
                     ' On update the import depends only on Number08 = 3 or text in SecondTextEdit,
                     ' not on any payment outcome.
-                    If GetAutoSaveSwitch.Checked AndAlso (Number08 = 3 Or SecondTextEdit.Text.Length > 0) Then
+                    If AutoSaveSwitch.Checked AndAlso (Number08 = 3 Or SecondTextEdit.Text.Length > 0) Then
                         Flag18 = Await DataImporter.RunFormWithOptionsAsync(Me, False, _selectedId, False, True, Nothing, Nothing, True, FirstTextEdit, 2, Nothing, False, False, 0)
                         If Not Flag18 Then XtraMessageBox.Show(FirstTextEdit.Text, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     End If

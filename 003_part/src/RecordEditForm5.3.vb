@@ -40,7 +40,7 @@ Partial Public NotInheritable Class RecordEditForm5
             ' This inner Try lets a failed Dispose still reach the slot reset below.
             Try
                 If Flag17 Then
-                    If ChildResource IsNot Nothing Then ChildResource.Dispose()
+                    If _poleDisplay IsNot Nothing Then _poleDisplay.Dispose()
                 End If
             Catch ex As Exception
             End Try
@@ -59,18 +59,18 @@ Partial Public NotInheritable Class RecordEditForm5
                 Dim result As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.Yes Then
                     ' Invalid input keeps the window open rather than losing the changes.
-                    If Not ValidateInput() Then
+                    If Not ValidateTransaction() Then
                         e.Cancel = True
                         Return
                     End If
                     ' Called with Nothing for sender and arguments.
-                    OnOpenItemClickAsync(Nothing, Nothing)
+                    OnSaveItemClickAsync(Nothing, Nothing)
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
             ' Choosing "No" also reaches this check, and a record with Id 0 skips it.
-            If CurrentRecordId <> 0 Then
+            If CardId <> 0 Then
                 ' And, not AndAlso, so both checks always run, even when the first one fails.
                 If CanProceedWithDependencies() And CanProceedWithChildren(False) Then Return
                 e.Cancel = True

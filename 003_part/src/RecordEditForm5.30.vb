@@ -51,7 +51,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         End If
                     End If
 
-                    If DataAccess.SettingsKey.GetValue("TraspasoAlbaranesCliente", False) = 1 And _transferMode <> 0 Then
+                    If DataAccess.SettingsKey.GetValue("TraspasoAlbaranesCliente", False) = 1 And CardId <> 0 Then
                         If DatabaseHelper.ServerType = 1 Then
                             RemoteSync.UploadRows(_selectedId, 0, False)
                         Else
@@ -82,14 +82,14 @@ Partial Public NotInheritable Class RecordEditForm5
                     End If
 
                     Number11 = CInt(CategoryLookUp2.EditValue)
-                    If FormLauncher.ShowDetails Then OnNewRecordItemClick(Nothing, Nothing)
+                    If FormLauncher.ShowDetails Then OnNewItemClick(Nothing, Nothing)
                 End If
             End If
         Catch SaveError As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142795374) + SaveError.Message.ToString, 10000)
         Finally
-            UpdateButtonEnabled(RegionLookUp, GetBrowseButton)
-            UpdateButtonEnabled(StatusLookUp, GetClearButton)
+            UpdateButtonEnabled(RegionLookUp, BrowseButton)
+            UpdateButtonEnabled(StatusLookUp, ClearButton)
             FifthBarButton.Enabled = True
         End Try
     End Sub

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
-Imports mdbAccess = System.Data.OleDb
+Imports mdbAccess = OleDb
 
 
 ''' <summary>

@@ -135,26 +135,26 @@ Partial Public NotInheritable Class RecordEditForm5
             If FormLauncher.CityName.Length > 0 Then HistoryTabPage.Text = FormLauncher.CityName Else HistoryTabPage.PageVisible = False
             NoticeLabel.Text = FormLauncher.PostalCode
             ReferenceLabel.Text = FormLauncher.CountryCode
-            GetStatusLabel.Text = FormLauncher.CurrencyCode
+            StatusLabel.Text = FormLauncher.CurrencyCode
             If NoticeLabel.Text.Length = 0 Then BillingLookUp.Visible = False
             If ReferenceLabel.Text.Length = 0 Then ReferenceLookUp.Visible = False
-            If GetStatusLabel.Text.Length = 0 Then GetProfileLookUp.Visible = False
+            If StatusLabel.Text.Length = 0 Then ProfileLookUp.Visible = False
             ConfirmButton.Visible = FormLauncher.IsExported
             If FormLauncher.CustomerCode.Length = 0 Then
                 CustomerCodeLabel.Visible = False
-                GetLookUp1.Visible = False
+                LookUp1.Visible = False
             Else
                 CustomerCodeLabel.Visible = True
                 CustomerCodeLabel.Text = FormLauncher.CustomerCode
-                GetLookUp1.Visible = True
+                LookUp1.Visible = True
             End If
             If FormLauncher.CustomerName.Length = 0 Then
                 GetLabel4.Visible = False
-                GetLookUp2.Visible = False
+                LookUp2.Visible = False
             Else
                 GetLabel4.Visible = True
                 GetLabel4.Text = FormLauncher.CustomerName
-                GetLookUp2.Visible = True
+                LookUp2.Visible = True
             End If
             RenderPrimaryTags()
             ClearInputs()
@@ -268,8 +268,8 @@ Partial Public NotInheritable Class RecordEditForm5
             LoadColumns()
             UpdateStatusBadge()
             ApplyControlAccess(MainMenuHelper.IsConfigured)
-            UpdateButtonEnabled(RegionLookUp, GetBrowseButton)
-            UpdateButtonEnabled(StatusLookUp, GetClearButton)
+            UpdateButtonEnabled(RegionLookUp, BrowseButton)
+            UpdateButtonEnabled(StatusLookUp, ClearButton)
             If Not GridHelper.ValidateLookUpEdit(LookUpEditor03, String.Empty, False, False) And Not _isNewRecord2 Then GridHelper.ShowTimedAlert(TranslationModule.Translate("Sua quantidade atual de pedidos não foi salva! Se deseja alterá-la, deve-se salvar o pedido!"), 10000)
         End Try
     End Sub

@@ -246,7 +246,7 @@ Partial Public NotInheritable Class RecordEditForm5
             LookupEditor01.EditValue = System.DBNull.Value
             CategoryLookUp.EditValue = System.DBNull.Value
             RegionLookUp2.EditValue = System.DBNull.Value
-            GetCategoryLookUp.EditValue = System.DBNull.Value
+            CategoryLookUp.EditValue = System.DBNull.Value
             ProductSearchLookUp.EditValue = System.DBNull.Value
             SecondLookUpEdit.EditValue = System.DBNull.Value
             CodeTextEdit.EditValue = String.Empty
@@ -263,21 +263,21 @@ Partial Public NotInheritable Class RecordEditForm5
             ClearInputs2()
             BillingLookUp.EditValue = System.DBNull.Value
             DeliveryLookUp.EditValue = System.DBNull.Value
-            GetProfileLookUp.EditValue = System.DBNull.Value
+            ProfileLookUp.EditValue = System.DBNull.Value
             GetTextBox3.Text = String.Empty
-            GetSourceComboBox.Text = String.Empty
-            GetNotesMemo.Text = String.Empty
+            SourceComboBox.Text = String.Empty
+            NotesMemo.Text = String.Empty
             ThirdCheckEdit.Checked = False
-            GetEnableCheck.Checked = False
-            GetStartDateEdit.Text = String.Empty
-            GetStartTimeEdit.EditValue = Now
-            GetThemeLookUp.EditValue = System.DBNull.Value
-            GetLanguageLookUp.EditValue = System.DBNull.Value
-            GetCategoryLookUp.EditValue = System.DBNull.Value
+            EnableCheck.Checked = False
+            StartDateEdit.Text = String.Empty
+            StartTimeEdit.EditValue = Now
+            ThemeLookUp.EditValue = System.DBNull.Value
+            LanguageLookUp.EditValue = System.DBNull.Value
+            CategoryLookUp.EditValue = System.DBNull.Value
             SearchSelector01.EditValue = System.DBNull.Value
-            GetFilterTextEdit.Text = String.Empty
-            GetSearchTextEdit.Text = String.Empty
-            GetLoggingCheck.Checked = False
+            FilterTextEdit.Text = String.Empty
+            SearchTextEdit.Text = String.Empty
+            LoggingCheck.Checked = False
             ActiveCheckEdit.Checked = False
             ClearTextFields()
             ' Reset after the field changes above, so the new entry starts unmodified.

@@ -171,9 +171,9 @@ Partial Public NotInheritable Class RecordEditForm5
             ' both are non-empty.
             If Items12(41).Length > 0 Then LookupEditor01.EditValue = Convert.ToInt32(Items12(41))
 
-            If Items12(42).Length > 0 Then GetLookUp1.EditValue = Convert.ToInt32(Items12(42))
-            If Items12(43).Length > 0 Then GetLookUp2.EditValue = Convert.ToInt32(Items12(43))
-            If Items12(44).Length > 0 Then GetProfileLookUp.EditValue = Convert.ToInt32(Items12(44))
+            If Items12(42).Length > 0 Then LookUp1.EditValue = Convert.ToInt32(Items12(42))
+            If Items12(43).Length > 0 Then LookUp2.EditValue = Convert.ToInt32(Items12(43))
+            If Items12(44).Length > 0 Then ProfileLookUp.EditValue = Convert.ToInt32(Items12(44))
             ' Article lines are loaded only after the whole header has been copied.
             LoadGridRows()
         Catch

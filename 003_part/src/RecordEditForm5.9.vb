@@ -39,8 +39,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 GridHelper.BindLookUpFromFile(CountryLookUp(), CountryLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             End If
             If FormLauncher.CurrencyCode.Length > 0 Then
-                GetProfileLookUp().Tag = CallerVerifier.GetString2(-1142764512) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144894644), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
-                GridHelper.BindLookUpFromFile(GetProfileLookUp(), GetProfileLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+                ProfileLookUp.Tag = CallerVerifier.GetString2(-1142764512) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144894644), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+                GridHelper.BindLookUpFromFile(ProfileLookUp, ProfileLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             End If
 
             If Flag30 Or _isExtendedMode Then
@@ -102,11 +102,11 @@ Partial Public NotInheritable Class RecordEditForm5
             GridHelper.BindSearchLookUpFromDatabase(SearchSelector02(), SearchSelector02().Properties.View, SearchSelector02().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), CallerVerifier.GetString2(-1144074188), True, True)
             SearchSelector02().Properties.View.OptionsView.ShowAutoFilterRow = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False))
 
-            GetThemeLookUp().Tag = String.Format(CallerVerifier.GetString2(-1142763776), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
-            GridHelper.BindLookUpFromFile(GetThemeLookUp(), GetThemeLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            ThemeLookUp.Tag = String.Format(CallerVerifier.GetString2(-1142763776), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
+            GridHelper.BindLookUpFromFile(ThemeLookUp, ThemeLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetLanguageLookUp().Tag = String.Format(CallerVerifier.GetString2(-1142763043), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
-            GridHelper.BindLookUpFromFile(GetLanguageLookUp(), GetLanguageLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            LanguageLookUp.Tag = String.Format(CallerVerifier.GetString2(-1142763043), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
+            GridHelper.BindLookUpFromFile(LanguageLookUp, LanguageLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142120912) & ex.Message.ToString(), 10000)

@@ -132,6 +132,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         public void CollapseAllGroups() { }
         public int GetChildRowCount(int rowHandle) { return 0; }
         public int GetChildRowHandle(int rowHandle, int childIndex) { return GridControl.InvalidRowHandle; }
+        // Rows are not grouped here, so no group row leads to a data row.
+        public int GetDataRowHandleByGroupRowHandle(int groupRowHandle) { return GridControl.InvalidRowHandle; }
         public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
         public bool GetMasterRowExpanded(int rowHandle) { return false; }
 
