@@ -44,9 +44,9 @@ Partial Public NotInheritable Class OptionsForm2
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143124051), UpdateCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144289295), LogCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144252680), TrayIconCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143124780), CheckEdit23.Checked, Microsoft.Win32.RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143124780), GeneralOptionCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125339), AutoStartCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125288), AppHelper.GetLookUpValueOrNull(LookUpEdit06, False), Microsoft.Win32.RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143125288), AppHelper.GetLookUpValueOrNull(EncodingChoice, False), Microsoft.Win32.RegistryValueKind.String)
             ' Decimal spin values are stored as String values, so a retry count of 3 is written as
             ' "3".
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143126008), RetryCountSpin.Value, Microsoft.Win32.RegistryValueKind.String)
