@@ -29,19 +29,19 @@ Partial Public Class ReportFilterForm11
 
     Private Sub OnFromDatePreviousClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Date drops the time part, so stepping always lands on midnight.
-        EditDate.DateTime = EditDate.DateTime.Date.AddDays(-1).Date
+        dateEditLast.DateTime = dateEditLast.DateTime.Date.AddDays(-1).Date
     End Sub
 
     Private Sub OnFromDateNextClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        EditDate.DateTime = EditDate.DateTime.Date.AddDays(1).Date
+        dateEditLast.DateTime = dateEditLast.DateTime.Date.AddDays(1).Date
     End Sub
 
     Private Sub OnToDatePreviousClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        EditDateTo.DateTime = EditDateTo.DateTime.Date.AddDays(-1).Date
+        dateEditFirst.DateTime = dateEditFirst.DateTime.Date.AddDays(-1).Date
     End Sub
 
     Private Sub OnToDateNextClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        EditDateTo.DateTime = EditDateTo.DateTime.Date.AddDays(1).Date
+        dateEditFirst.DateTime = dateEditFirst.DateTime.Date.AddDays(1).Date
     End Sub
 
     Public Sub ValidateFromDate()
@@ -63,11 +63,11 @@ Partial Public Class ReportFilterForm11
             ' unchanged, the editor gets AliceBlue to mark "no data", and the sentinel itself is
             ' still shown.
             If firstDate = CDate("2100-01-01") Then
-                EditDate.BackColor = Color.AliceBlue
+                dateEditLast.BackColor = Color.AliceBlue
             Else
-                EditDate.BackColor = Color.Azure
+                dateEditLast.BackColor = Color.Azure
             End If
-            EditDate.EditValue = firstDate
+            dateEditLast.EditValue = firstDate
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error while reading the start date: " & ex.Message.ToString, 10000)
         End Try
@@ -89,11 +89,11 @@ Partial Public Class ReportFilterForm11
             ' 1900-01-01 is the matching sentinel for the end date: with no non-null DateTo in
             ' either table, the editor turns AliceBlue and shows it.
             If lastDate = CDate("1900-01-01") Then
-                EditDateTo.BackColor = Color.AliceBlue
+                dateEditFirst.BackColor = Color.AliceBlue
             Else
-                EditDateTo.BackColor = Color.Azure
+                dateEditFirst.BackColor = Color.Azure
             End If
-            EditDateTo.EditValue = lastDate
+            dateEditFirst.EditValue = lastDate
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error while reading the end date: " & ex.Message.ToString, 10000)
         End Try
@@ -134,18 +134,18 @@ Partial Public Class ReportFilterForm11
                 End If
             Next
             table.AcceptChanges()
-            GridHelper.BindLookUpTable(ProjectLookUp, table, "Description", "Code", String.Empty, False, 12)
+            GridHelper.BindLookUpTable(lookupEdit, table, "Description", "Code", String.Empty, False, 12)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error while loading the filter list: " & ex.Message.ToString, 10000)
         End Try
     End Sub
 
-    Private Sub OnFilterChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProjectLookUp.EditValueChanged
+    Private Sub OnFilterChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lookupEdit.EditValueChanged
         Try
             ' Ticks must be set before RefreshCheckedNodes reads them.
-            CheckTreeNodes(CStr(ProjectLookUp.EditValue))
+            CheckTreeNodes(CStr(lookupEdit.EditValue))
             RefreshCheckedNodes()
-            TreeViewFilter.ExpandAll()
+            TreeView1.ExpandAll()
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error while applying the filter: " & ex.Message.ToString, 10000)
         End Try
@@ -159,7 +159,7 @@ Partial Public Class ReportFilterForm11
     Private Sub CheckTreeNodes(ByVal names As String)
         Dim childNode As TreeNode
         Dim nameList As List(Of String) = names.Split(","c).Select(Function(name) name.Trim()).ToList()
-        For Each parentNode As TreeNode In TreeViewFilter.Nodes(0).Nodes
+        For Each parentNode As TreeNode In TreeView1.Nodes(0).Nodes
             For Each childNode In parentNode.Nodes
                 If nameList.Contains(childNode.Name) Then
                     childNode.Checked = True
@@ -168,6 +168,15 @@ Partial Public Class ReportFilterForm11
                 End If
             Next
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The groups and items of the filter tree are not in the source: this gives the tree the root
+    ''' node that CheckTreeNodes and RefreshCheckedNodes read, with nothing under it.
+    ''' </summary>
+    Private Sub BuildFilterTree()
+        TreeView1.Nodes.Clear()
+        TreeView1.Nodes.Add(NameOf(BuildFilterTree))
     End Sub
 
     Private Sub SetItemCaption(ByVal item As DevExpress.XtraBars.BarButtonItem, ByVal caption As String)

@@ -26,11 +26,11 @@ Partial Public NotInheritable Class ReportFilterForm11
                 CType(ClearButton, BarItem).Enabled = False
             End If
 
-            SetItemCaption(GetReport1Button(), _fiscalPeriod.Rep1Synalasomenoi)
+            SetItemCaption(applyButton, _fiscalPeriod.Rep1Synalasomenoi)
             SetItemCaption(showButton, _fiscalPeriod.Rep2SynalasomenoiKK1)
             SetItemCaption(cancelButton, _fiscalPeriod.Rep3KK2)
-            SetItemCaption(GetReport4Button(), _fiscalPeriod.Rep4SynoloExodaByMonth)
-            SetItemCaption(GetReport5Button(), _fiscalPeriod.Rep5SynoloEsodaByMonth)
+            SetItemCaption(hideButton, _fiscalPeriod.Rep4SynoloExodaByMonth)
+            SetItemCaption(undoButton, _fiscalPeriod.Rep5SynoloEsodaByMonth)
             SetItemCaption(redoButton, _fiscalPeriod.Rep6ExodaByMonthDetails)
             SetItemCaption(firstButton, _fiscalPeriod.Rep7EsodaByMonthDetails)
             SetItemCaption(lastButton, _fiscalPeriod.Rep8KK1ByMonth)
@@ -41,35 +41,35 @@ Partial Public NotInheritable Class ReportFilterForm11
             ValidateToDate()
 
             ' The Tag is set before binding because the bind call takes its key from the Tag.
-            GetFirstFilterCombo().Tag = "Rep5"
-            GridHelper.BindCheckedComboBoxToQuery(GetFirstFilterCombo(), CStr(GetFirstFilterCombo().Tag), "AAF", "Käσtε@tΘ[χ6@KuπΔπyaS17@Σsvxtiki57@πtym@H3")
+            FirstFilterCombo.Tag = "Rep5"
+            GridHelper.BindCheckedComboBoxToQuery(FirstFilterCombo, CStr(FirstFilterCombo.Tag), "AAF", "Käσtε@tΘ[χ6@KuπΔπyaS17@Σsvxtiki57@πtym@H3")
             ' Every item starts checked, so the first load is not narrowed by this filter.
-            GetFirstFilterCombo().CheckAll()
+            FirstFilterCombo.CheckAll()
 
-            GetSecondFilterCombo().Tag = "Rep6"
-            GridHelper.BindCheckedComboBoxToQuery(GetSecondFilterCombo(), CStr(GetSecondFilterCombo().Tag), "AAF", "Käσtε@Ω^ΔπtakaC6@D8^85@πtym@H3")
-            GetSecondFilterCombo().CheckAll()
+            SecondFilterCombo.Tag = "Rep6"
+            GridHelper.BindCheckedComboBoxToQuery(SecondFilterCombo, CStr(SecondFilterCombo.Tag), "AAF", "Käσtε@Ω^ΔπtakaC6@D8^85@πtym@H3")
+            SecondFilterCombo.CheckAll()
 
-            GetThirdFilterCombo().Tag = "Rep7"
-            GridHelper.BindCheckedComboBoxToQuery(GetThirdFilterCombo(), CStr(GetThirdFilterCombo().Tag), "AAF", "Κωδ_Οσωνεπώνυμο")
-            GetThirdFilterCombo().CheckAll()
+            ThirdFilterCombo.Tag = "Rep7"
+            GridHelper.BindCheckedComboBoxToQuery(ThirdFilterCombo, CStr(ThirdFilterCombo.Tag), "AAF", "Κωδ_Οσωνεπώνυμο")
+            ThirdFilterCombo.CheckAll()
 
-            GetFifthFilterCombo().Tag = "Rep8"
-            GridHelper.BindCheckedComboBoxToQuery(GetFifthFilterCombo(), CStr(GetFifthFilterCombo().Tag), "AAF", "Käσtε@kk1@[U@Hssk66[")
-            GetFifthFilterCombo().CheckAll()
+            FifthFilterCombo.Tag = "Rep8"
+            GridHelper.BindCheckedComboBoxToQuery(FifthFilterCombo, CStr(FifthFilterCombo.Tag), "AAF", "Käσtε@kk1@[U@Hssk66[")
+            FifthFilterCombo.CheckAll()
 
-            GetFourthFilterCombo().Tag = "Rep9"
-            GridHelper.BindCheckedComboBoxToQuery(GetFourthFilterCombo(), CStr(GetFourthFilterCombo().Tag), "AAF", "Käσtε@poso@HψSsk66[")
-            GetFourthFilterCombo().CheckAll()
+            FourthFilterCombo.Tag = "Rep9"
+            GridHelper.BindCheckedComboBoxToQuery(FourthFilterCombo, CStr(FourthFilterCombo.Tag), "AAF", "Käσtε@poso@HψSsk66[")
+            FourthFilterCombo.CheckAll()
 
-            GetSixthFilterCombo().Tag = "Rep10"
-            GridHelper.BindCheckedComboBoxToQuery(GetSixthFilterCombo(), CStr(GetSixthFilterCombo().Tag), "AAF", "Käσtε@kerdo6×[")
-            GetSixthFilterCombo().CheckAll()
+            SixthFilterCombo.Tag = "Rep10"
+            GridHelper.BindCheckedComboBoxToQuery(SixthFilterCombo, CStr(SixthFilterCombo.Tag), "AAF", "Käσtε@kerdo6×[")
+            SixthFilterCombo.CheckAll()
 
-            GetPeriodLookUp().Tag = "Rep3"
-            GridHelper.BindLookUpFromFile(GetPeriodLookUp(), CStr(GetPeriodLookUp().Tag), "AAF", "Käσtε@πsn@πo@[3U5×U@3 πtaP8", String.Empty, False, 12)
+            PeriodLookUp.Tag = "Rep3"
+            GridHelper.BindLookUpFromFile(PeriodLookUp, CStr(PeriodLookUp.Tag), "AAF", "Käσtε@πsn@πo@[3U5×U@3 πtaP8", String.Empty, False, 12)
             ' The period lookup is given its starting value only after it has been bound.
-            GetPeriodLookUp().EditValue = 1
+            PeriodLookUp.EditValue = 1
 
             LoadFilterItems(_fiscalPeriod.ListKK1Ids)
         Catch ex As Exception
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             _checkedItemCount = 0
             ' Only two levels under the first root node are read. Deeper nodes never reach the
             ' filter or the counts.
-            rootNode = GetFilterTree().Nodes(0)
+            rootNode = TreeView1.Nodes(0)
             For Each groupNode In rootNode.Nodes
                 checkedChildren = 0
                 For Each childNode As TreeNode In groupNode.Nodes
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class ReportFilterForm11
 
             ' The built filter is kept in the tree's Tag, where it can be read later without
             ' rebuilding it.
-            GetFilterTree().Tag = filter
+            TreeView1.Tag = filter
 
             ' The root is checked only when every group ended up checked in the loop above.
             If rootNode.Nodes.Count = checkedGroups Then
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             ' A new window is created and made owned only when ActivateOwnedForm returns False for
             ' this caption.
             If FormLauncher.ActivateOwnedForm(Me, "Die@ 3 sDx Täky sMu kTikΦïSeis (worlds)") = False Then
-                Dim selectionForm As New TreeSelectionForm2(Nothing, Nothing, GetFirstFilterCombo(), Nothing)
+                Dim selectionForm As New TreeSelectionForm2(Nothing, Nothing, FirstFilterCombo, Nothing)
                 AddOwnedForm(selectionForm)
                 selectionForm.Show()
             End If
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     Private Sub UpdateFirstSelectionCount(sender As Object, e As EventArgs)
         Try
-            If GetFirstFilterCombo().EditValue = String.Empty Then
+            If FirstFilterCombo.EditValue = String.Empty Then
                 ' _selectedCount is shared by all five count handlers, so it only holds the count
                 ' from the last handler that ran.
                 _selectedCount = 0
@@ -200,27 +200,27 @@ Partial Public NotInheritable Class ReportFilterForm11
                 ' The count is the number of comma-separated items: "3,7,9" gives 3. More than
                 ' 32767 items overflows Short, the error is swallowed, and the label keeps its old
                 ' text.
-                _selectedCount = CShort(GetFirstFilterCombo().EditValue.ToString().Split(","c).Length)
+                _selectedCount = CShort(FirstFilterCombo.EditValue.ToString().Split(","c).Length)
             End If
-            GetFirstCountLabel().Text = "MH μφIAλ8/MEV8" & _selectedCount.ToString & ")"
+            FirstCountLabel.Text = "MH μφIAλ8/MEV8" & _selectedCount.ToString & ")"
         Catch
             'do nothing
         End Try
     End Sub
 
     Private Sub OnExpandAllClick(sender As Object, e As EventArgs)
-        GetFilterTree().ExpandAll()
+        TreeView1.ExpandAll()
     End Sub
 
     Private Sub OnCollapseAllClick(sender As Object, e As EventArgs)
-        GetFilterTree().CollapseAll()
+        TreeView1.CollapseAll()
     End Sub
     Private Sub OnSelectAllRowsClick(sender As Object, e As EventArgs)
-        GetResultView().SelectAll()
+        GridView1.SelectAll()
     End Sub
 
     Private Sub OnClearSelectionClick(sender As Object, e As EventArgs)
-        GetResultView().ClearSelection()
+        GridView1.ClearSelection()
     End Sub
     Private Sub OnClearFilterClick(sender As Object, e As ItemClickEventArgs)
         ReportHelper.ShowControlPreview(Me, String.Empty)
@@ -228,18 +228,18 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private Sub OnCopyGridClick(sender As Object, e As EventArgs)
         ' MultiSelect must be on before SelectAll, or only the focused row is selected and copied.
         ' It stays on afterwards.
-        GetResultView().OptionsSelection.MultiSelect = True
-        GetResultView().SelectAll()
-        GetResultView().CopyToClipboard()
+        GridView1.OptionsSelection.MultiSelect = True
+        GridView1.SelectAll()
+        GridView1.CopyToClipboard()
         GridHelper.ShowErrorAlert("sVKδiΣNk Σηυ×ψ穰ka 汉ΊC9ΛDHΐMΕνΑ (FBeats)", 5000)
     End Sub
     Private Sub OnExportGridClick(sender As Object, e As ItemClickEventArgs)
         Try
-            Dim view As GridView = TryCast(ResultGrid.MainView, GridView)
+            Dim view As GridView = TryCast(GridControl1.MainView, GridView)
             ' A main view that is not a GridView is skipped without a message, and export errors
             ' are swallowed.
             If view Is Nothing Then Return
-            GridHelper.ExportGridView(ResultGrid, view, CStr(GetTitleEdit().EditValue), False, True)
+            GridHelper.ExportGridView(GridControl1, view, CStr(TitleEdit.EditValue), False, True)
         Catch
         End Try
     End Sub
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private Sub OpenSummaryView(sender As Object, e As EventArgs)
         Try
             If FormLauncher.ActivateOwnedForm(Me, "4ΗФHRS4 Φ1λygv (Main Filters)") = False Then
-                Dim pickerForm As New ItemPickerForm(Nothing, Nothing, GetFirstFilterCombo(), 1)
+                Dim pickerForm As New ItemPickerForm(Nothing, Nothing, FirstFilterCombo, 1)
                 AddOwnedForm(pickerForm)
                 pickerForm.Show()
             End If
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private Sub OpenDetailView(sender As Object, e As EventArgs)
         Try
             If FormLauncher.ActivateOwnedForm(Me, "4ΗФHRS4 Φ1λygv (Main Filters)") = False Then
-                Dim pickerForm As New ItemPickerForm(Nothing, Nothing, GetFirstFilterCombo(), 2)
+                Dim pickerForm As New ItemPickerForm(Nothing, Nothing, FirstFilterCombo, 2)
                 AddOwnedForm(pickerForm)
                 pickerForm.Show()
             End If
@@ -270,12 +270,12 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     Private Sub UpdateSecondSelectionCount(sender As Object, e As EventArgs)
         Try
-            If GetSecondFilterCombo().EditValue = String.Empty Then
+            If SecondFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
             Else
-                _selectedCount = CShort(GetSecondFilterCombo().EditValue.ToString().Split(","c).Length)
+                _selectedCount = CShort(SecondFilterCombo.EditValue.ToString().Split(","c).Length)
             End If
-            GetSecondCountLabel().Text = "MeVuH9 UHεfaE6ΩN KiλMos (Choose Employee) :  " & _selectedCount.ToString & ")"
+            SecondCountLabel.Text = "MeVuH9 UHεfaE6ΩN KiλMos (Choose Employee) :  " & _selectedCount.ToString & ")"
         Catch
             'do nothing
         End Try
@@ -283,12 +283,12 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     Private Sub UpdateThirdSelectionCount(sender As Object, e As EventArgs)
         Try
-            If GetThirdFilterCombo().EditValue = String.Empty Then
+            If ThirdFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
             Else
-                _selectedCount = CShort(GetThirdFilterCombo().EditValue.ToString().Split(","c).Length)
+                _selectedCount = CShort(ThirdFilterCombo.EditValue.ToString().Split(","c).Length)
             End If
-            GetThirdCountLabel().Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  {0}", _selectedCount.ToString)
+            ThirdCountLabel.Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  {0}", _selectedCount.ToString)
         Catch
             'do nothing
         End Try
@@ -296,10 +296,10 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     Private Sub UpdateFourthSelectionCount(sender As Object, e As EventArgs)
         Try
-            If GetFourthFilterCombo().EditValue = String.Empty Then
+            If FourthFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
             Else
-                _selectedCount = CShort(GetFourthFilterCombo().EditValue.ToString().Split(","c).Length)
+                _selectedCount = CShort(FourthFilterCombo.EditValue.ToString().Split(","c).Length)
             End If
             totalLabel.Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  {0}", _selectedCount.ToString)
         Catch
@@ -336,12 +336,12 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     Private Sub UpdateFifthSelectionCount(sender As Object, e As EventArgs)
         Try
-            If GetFifthFilterCombo().EditValue = String.Empty Then
+            If FifthFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
             Else
-                _selectedCount = CShort(GetFifthFilterCombo().EditValue.ToString().Split(","c).Length)
+                _selectedCount = CShort(FifthFilterCombo.EditValue.ToString().Split(","c).Length)
             End If
-            GetFifthCountLabel().Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  (KK1) {0}", _selectedCount.ToString)
+            FifthCountLabel.Text = String.Format("Suve39Kn tαν E0pΔπiωn (Epilogeis) :  (KK1) {0}", _selectedCount.ToString)
         Catch
             'do nothing
         End Try
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                 XtraMessageBox.Show("Θa τθ3kUv ο εrΥαZ9MeVOS (odigos) ΔεΝ εμzeTAZeΤΑ1 SτA skeParMENa στοiXeÎA", "ΠvoEιλoS", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
-            GetSecondFilterCombo().EditValue = DataAccess2.ConcatenateColumn(String.Format("Κātαν σUáIÑ®7κΣ{0} (co3u@ssus)", _fiscalPeriod.EpagelmaOdigos), ",", False)
+            SecondFilterCombo.EditValue = DataAccess2.ConcatenateColumn(String.Format("Κātαν σUáIÑ®7κΣ{0} (co3u@ssus)", _fiscalPeriod.EpagelmaOdigos), ",", False)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Sύμvα ksk Sτθ°µ.Ρυεϊsï ο εrγxP4H:u7 τα4λyζêTAI : " + ex.Message.ToString, 10000)
         End Try
@@ -370,7 +370,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                 XtraMessageBox.Show("Θa τθ3kUv ο εrΥαZ9MeVOS (odigos) ΔεΝ εμzeTAZeΤΑ1 SτA skeParMENa στοiXeÎA", "ΠvoEιλoS", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
-            GetSecondFilterCombo().EditValue = DataAccess2.ConcatenateColumn(String.Format("Κātαν σUáIÑ®7κΣ{0} (co3u@ssus)", _fiscalPeriod.EpagelmaPelatis), ",", False)
+            SecondFilterCombo.EditValue = DataAccess2.ConcatenateColumn(String.Format("Κātαν σUáIÑ®7κΣ{0} (co3u@ssus)", _fiscalPeriod.EpagelmaPelatis), ",", False)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Sύμvα ksk Sτθ°µ.Ρυεϊsï ο εrγxP4H:u7 τα4λyζêTAI : " + ex.Message.ToString, 10000)
         End Try
@@ -381,17 +381,17 @@ Partial Public NotInheritable Class ReportFilterForm11
                 XtraMessageBox.Show("Θa τθ3kUv ο εrΥαZ9MeVOS (odigos) ΔεΝ εμzeTAZeΤΑ1 SτA skeParMENa στοiXeÎA", "ΠvoEιλoS", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
-            GetSecondFilterCombo().EditValue = DataAccess2.ConcatenateColumn(String.Format("Κātαν σUáIÑ®7κΣ{0} (co3u@ssus)", _fiscalPeriod.EpagelmaPromiteftis), ",", False)
+            SecondFilterCombo.EditValue = DataAccess2.ConcatenateColumn(String.Format("Κātαν σUáIÑ®7κΣ{0} (co3u@ssus)", _fiscalPeriod.EpagelmaPromiteftis), ",", False)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Sύμvα ksk Sτθ°µ.Ρυεϊsï ο εrγxP4H:u7 τα4λyζêTAI : " + ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub OnFilterChanged(sender As Object, e As ItemClickEventArgs)
-        GridHelper.CheckAllComboBoxItems(GetSecondFilterCombo())
+        GridHelper.CheckAllComboBoxItems(SecondFilterCombo)
     End Sub
     Private Sub OpenPrintPreview(sender As Object, e As EventArgs)
         ' ShowDialog blocks this form until the selection window closes.
-        Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, GetSecondFilterCombo(), String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+        Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, SecondFilterCombo, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         AddOwnedForm(selectionForm)
         selectionForm.ShowDialog()
     End Sub
@@ -406,71 +406,71 @@ Partial Public NotInheritable Class ReportFilterForm11
     End Sub
 
     Private Sub OnToggleColumnAutoWidthClick(sender As Object, e As EventArgs)
-        GetResultView().OptionsView.ColumnAutoWidth = Not GetResultView().OptionsView.ColumnAutoWidth
+        GridView1.OptionsView.ColumnAutoWidth = Not GridView1.OptionsView.ColumnAutoWidth
     End Sub
 
     Private Sub OnLoadGridClick(sender As Object, e As EventArgs)
         ' The button is disabled and the wait form shown before the query runs. Finally undoes
         ' both, even on the early Return for an empty result.
-        GetLoadButton().Enabled = False
+        LoadButton.Enabled = False
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
         Try
             Dim table As DataTable = BuildReportTable()
             ' The old data and columns are cleared before the empty check. An empty or missing
             ' result therefore leaves an empty grid, not the previous one.
-            ResultGrid.DataSource = Nothing
-            GetResultView().Columns.Clear()
+            GridControl1.DataSource = Nothing
+            GridView1.Columns.Clear()
 
             If table Is Nothing OrElse table.Rows.Count = 0 Then
                 GridHelper.ShowTimedAlert("Δeν εvp1σKO5 8ζEVψΦóYQ5SEIS lank1Ú", 10000)
                 Return
             End If
-            ResultGrid.DataSource = table
+            GridControl1.DataSource = table
             ' The result table must contain these named columns. A missing one yields Nothing,
             ' throws, and leaves the grid half configured.
-            GetResultView().Columns("AAF").Visible = False
-            GetResultView().Columns("NmNsDtAMuó_Indate").Visible = False
-            GetResultView().Columns("Κωδ_Οσωνεπώνυμο").Width = 150
-            GetResultView().Columns("Κωδ_Οσωνεπώνυμο").Fixed = FixedStyle.Left
-            GetResultView().Columns("Κωδ_Οσωνεπώνυμο").AppearanceCell.BackColor = Color.LightPink
+            GridView1.Columns("AAF").Visible = False
+            GridView1.Columns("NmNsDtAMuó_Indate").Visible = False
+            GridView1.Columns("Κωδ_Οσωνεπώνυμο").Width = 150
+            GridView1.Columns("Κωδ_Οσωνεπώνυμο").Fixed = FixedStyle.Left
+            GridView1.Columns("Κωδ_Οσωνεπώνυμο").AppearanceCell.BackColor = Color.LightPink
             _columnEditor = GridHelper.CreatePrecisionTextEdit(2, 2)
-            ResultGrid.RepositoryItems.Add(_columnEditor)
+            GridControl1.RepositoryItems.Add(_columnEditor)
             ' Rules are cleared on every load so that reloading does not stack another set of data
             ' bars and colour scales.
-            GetResultView().FormatRules.Clear()
+            GridView1.FormatRules.Clear()
 
-            For _columnIndex = 0 To GetResultView().Columns.Count - 1
-                If GetResultView().Columns(_columnIndex).Name.StartsWith("MM") Then
-                    GetResultView().Columns(_columnIndex).AppearanceCell.BackColor = Color.LemonChiffon
+            For _columnIndex = 0 To GridView1.Columns.Count - 1
+                If GridView1.Columns(_columnIndex).Name.StartsWith("MM") Then
+                    GridView1.Columns(_columnIndex).AppearanceCell.BackColor = Color.LemonChiffon
                 End If
                 ' The first three columns keep their default editor and format. DKH0 gets a plain
                 ' number format instead of the shared two-decimal editor.
                 If _columnIndex > 2 Then
-                    If GetResultView().Columns(_columnIndex).Name <> "DKH0" Then
-                        GetResultView().Columns(_columnIndex).ColumnEdit = _columnEditor
+                    If GridView1.Columns(_columnIndex).Name <> "DKH0" Then
+                        GridView1.Columns(_columnIndex).ColumnEdit = _columnEditor
                         ' The first three characters of the column name are dropped to get the
                         ' name passed to the formatter. A name shorter than three characters
                         ' throws here and stops the rest of the column setup.
-                        GridHelper.FormatNumericColumnDecimals(GetResultView(), GetResultView().Columns(_columnIndex).Name.Substring(3, GetResultView().Columns(_columnIndex).Name.Length - 3), 2)
-                        If GetMergeCheck().Checked = True Then
-                            FormLauncher.AddDataBarRule(GetResultView(), GetResultView().Columns(_columnIndex).FieldName)
+                        GridHelper.FormatNumericColumnDecimals(GridView1, GridView1.Columns(_columnIndex).Name.Substring(3, GridView1.Columns(_columnIndex).Name.Length - 3), 2)
+                        If MergeCheck.Checked = True Then
+                            FormLauncher.AddDataBarRule(GridView1, GridView1.Columns(_columnIndex).FieldName)
                         End If
                     Else
-                        GridHelper.FormatColumnAsNumber(GetResultView(), "DKH0", 2)
+                        GridHelper.FormatColumnAsNumber(GridView1, "DKH0", 2)
                     End If
                 End If
             Next
-            GetResultView().Columns("Συνολο Ημερ").AppearanceCell.BackColor = Color.LightSkyBlue
-            GetResultView().Columns("Συνολο").AppearanceCell.BackColor = Color.LightSkyBlue
+            GridView1.Columns("Συνολο Ημερ").AppearanceCell.BackColor = Color.LightSkyBlue
+            GridView1.Columns("Συνολο").AppearanceCell.BackColor = Color.LightSkyBlue
 
-            If GetMergeCheck().Checked = True Then
-                FormLauncher.Add3ColorScaleRule(GetResultView(), GetResultView().Columns("DKH0").FieldName)
+            If MergeCheck.Checked = True Then
+                FormLauncher.Add3ColorScaleRule(GridView1, GridView1.Columns("DKH0").FieldName)
             End If
-            GetResultView().Columns("DKH0").ToolTip = "Κωδικός Εργαζομένου στην ΕΦΚΑ Αφορά 12ψήφιο από 20 τελευταίους χαρακτήρες Εφόσον ο κωδ ΙΚΑ έχει 20 ψηφία !!!"
+            GridView1.Columns("DKH0").ToolTip = "Κωδικός Εργαζομένου στην ΕΦΚΑ Αφορά 12ψήφιο από 20 τελευταίους χαρακτήρες Εφόσον ο κωδ ΙΚΑ έχει 20 ψηφία !!!"
         Catch ex As Exception
             GridHelper.ShowTimedAlert("KaniK1a asFaliaS sta8erakISteg plus pineg : " + ex.Message.ToString, 10000)
         Finally
-            GetLoadButton().Enabled = True
+            LoadButton.Enabled = True
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub

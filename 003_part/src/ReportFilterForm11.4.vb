@@ -161,17 +161,17 @@ Partial Public NotInheritable Class ReportFilterForm11
                 Return Nothing
             End If
 
-            progressBarItem.Visibility = BarItemVisibility.Always
-            progressRepositoryItem.Maximum = queryTable.Rows.Count
-            progressRepositoryItem.Minimum = 0
-            progressRepositoryItem.PercentView = True
-            progressBarItem.EditValue = 0
-            progressBarItem.Caption = CallerVerifier.GetString2(-1143000302)
+            DurumGostergesi.Visibility = BarItemVisibility.Always
+            RepositoryItemProgressBar1.Maximum = queryTable.Rows.Count
+            RepositoryItemProgressBar1.Minimum = 0
+            RepositoryItemProgressBar1.PercentView = True
+            DurumGostergesi.EditValue = 0
+            DurumGostergesi.Caption = CallerVerifier.GetString2(-1143000302)
             _rowIndex = 0
             For Each resultRow As Object In queryTable.Rows
                 _rowIndex += 1
-                progressBarItem.EditValue = _rowIndex
-                progressBarItem.Refresh()
+                DurumGostergesi.EditValue = _rowIndex
+                DurumGostergesi.Refresh()
                 foundRow = reportTable.Rows.Find(resultRow(CallerVerifier.GetString2(-1144608893)))
                 If foundRow IsNot Nothing Then
                     foundRow.BeginEdit()
@@ -211,15 +211,15 @@ Partial Public NotInheritable Class ReportFilterForm11
             End If
 
             _rowIndex = 0
-            progressRepositoryItem.Maximum = queryTable.Rows.Count
-            progressRepositoryItem.Minimum = 0
-            progressRepositoryItem.PercentView = True
-            progressBarItem.EditValue = 0
-            progressBarItem.Caption = CallerVerifier.GetString2(-1142998967)
+            RepositoryItemProgressBar1.Maximum = queryTable.Rows.Count
+            RepositoryItemProgressBar1.Minimum = 0
+            RepositoryItemProgressBar1.PercentView = True
+            DurumGostergesi.EditValue = 0
+            DurumGostergesi.Caption = CallerVerifier.GetString2(-1142998967)
             For Each hallResultRow As Object In queryTable.Rows
                 _rowIndex += 1
-                progressBarItem.EditValue = _rowIndex
-                progressBarItem.Refresh()
+                DurumGostergesi.EditValue = _rowIndex
+                DurumGostergesi.Refresh()
                 foundRow = reportTable.Rows.Find(hallResultRow(CallerVerifier.GetString2(-1144608893)))
                 If foundRow IsNot Nothing Then
                     foundRow.BeginEdit()
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143001780) & ex.Message.ToString, 10000)
             Return Nothing
         Finally
-            progressBarItem.Visibility = BarItemVisibility.Never
+            DurumGostergesi.Visibility = BarItemVisibility.Never
         End Try
     End Function
 #End Region

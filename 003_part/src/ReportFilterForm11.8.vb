@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     Private Function ResolveTagValue() As String
         Try
-            _tagValue = CStr(GetSelectedItem().Tag)
+            _tagValue = CStr(SelectedItem.Tag)
             ' This tag value is tested before the non-empty branch, which would otherwise take it.
             If _tagValue = CallerVerifier.GetString2(-1143003005) Then
                 Return CallerVerifier.GetString2(-1143014879)
@@ -28,5 +28,27 @@ Partial Public NotInheritable Class ReportFilterForm11
     Public NotInheritable Class ReportFilter
         Private _firstValue As String
         Private _secondValue As String
+
+        ' The filter expression and the folder key ReadFilterSettings gives it, read back by the
+        ' report queries.
+        Public Sub SetFilterExpression(ByVal value As String)
+            _firstValue = value
+        End Sub
+
+        Public Sub SetFolderKey(ByVal value As String)
+            _secondValue = value
+        End Sub
+
+        Public Function GetModelId() As String
+            Return _firstValue
+        End Function
+
+        Public Function GetPeriodFilter() As String
+            Return _firstValue
+        End Function
+
+        Public Function GetBranchId() As String
+            Return _secondValue
+        End Function
     End Class
 End Class

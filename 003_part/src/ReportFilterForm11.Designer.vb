@@ -1146,6 +1146,63 @@ Partial Public NotInheritable Class ReportFilterForm11
         CType(Me.xtraTabControlMain, System.ComponentModel.ISupportInitialize).EndInit()
         Me.xtraTabControlMain.ResumeLayout(False)
         Me.XtraTabPage2.ResumeLayout(False)
+        ' The controls the other pieces' code uses that no piece creates, in one scrolling panel.
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel() With {.Dock = System.Windows.Forms.DockStyle.Bottom, .Height = 120, .AutoScroll = True}
+        Me.FirstFilterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.SecondFilterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.ThirdFilterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.FourthFilterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.FifthFilterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.SixthFilterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.PeriodLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TitleEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.LoadButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.MergeCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.FirstCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SecondCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ThirdCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.FifthCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SelectedItem = New DevExpress.XtraEditors.LookUpEdit()
+        Me.storeCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.periodCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.hallCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.managerCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.departmentTypeCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.employeeCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.typeFilterControl = New DevExpress.XtraEditors.LookUpEdit()
+        Me.dateFromEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.dateToEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.totalRowCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.LueNgordinh = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LueThangThu = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LueTuanThu = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LueKPI_2023 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LueNha_May = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LueChiTieu = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LueTransfer = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LueKPIId = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LueNhom = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.kindEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.companyEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.StadioEpiheiriseonGroupEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AmesosSynergatiGroupEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DT_checkedIListBoxControl_AansV_product_transfer_status = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.EditAciklama = New DevExpress.XtraEditors.CheckEdit()
+        Me.EditKod = New DevExpress.XtraEditors.CheckEdit()
+        Me.Gv_Main = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.EditUrunList = New DevExpress.XtraBars.BarEditItem()
+        Me.EditUrunList.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.FirstFilterCombo, Me.SecondFilterCombo, Me.ThirdFilterCombo, Me.FourthFilterCombo, Me.FifthFilterCombo, Me.SixthFilterCombo,
+            Me.PeriodLookUp, Me.TitleEdit, Me.LoadButton, Me.MergeCheck, Me.FirstCountLabel, Me.SecondCountLabel,
+            Me.ThirdCountLabel, Me.FifthCountLabel, Me.SelectedItem, Me.storeCheckedCombo, Me.periodCheckedCombo, Me.hallCheckedCombo,
+            Me.managerCheckedCombo, Me.departmentTypeCheckedCombo, Me.employeeCheckedCombo, Me.typeFilterControl, Me.dateFromEdit, Me.dateToEdit,
+            Me.totalRowCheck, Me.LueNgordinh, Me.LueThangThu, Me.LueTuanThu, Me.LueKPI_2023, Me.LueNha_May,
+            Me.LueChiTieu, Me.LueTransfer, Me.LueKPIId, Me.LueNhom, Me.kindEdit, Me.companyEdit,
+            Me.StadioEpiheiriseonGroupEdit, Me.AmesosSynergatiGroupEdit, Me.DT_checkedIListBoxControl_AansV_product_transfer_status, Me.EditAciklama, Me.EditKod})
+        layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.Gv_Main})
+        Me.MainBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.EditUrunList})
+        Me.MainBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.EditUrunList})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -1240,4 +1297,47 @@ Partial Public NotInheritable Class ReportFilterForm11
     Friend WithEvents dateEditLast As DevExpress.XtraEditors.DateEdit
     Friend WithEvents xtraTabControlMain As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents FirstFilterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents SecondFilterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents ThirdFilterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents FourthFilterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents FifthFilterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents SixthFilterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents PeriodLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TitleEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LoadButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents MergeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FirstCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SecondCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ThirdCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FifthCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SelectedItem As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents storeCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents periodCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents hallCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents managerCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents departmentTypeCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents employeeCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents typeFilterControl As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dateFromEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateToEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents totalRowCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LueNgordinh As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LueThangThu As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LueTuanThu As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LueKPI_2023 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LueNha_May As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LueChiTieu As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LueTransfer As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LueKPIId As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LueNhom As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents kindEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents companyEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents StadioEpiheiriseonGroupEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AmesosSynergatiGroupEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DT_checkedIListBoxControl_AansV_product_transfer_status As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents EditAciklama As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents EditKod As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Gv_Main As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents EditUrunList As DevExpress.XtraBars.BarEditItem
 End Class

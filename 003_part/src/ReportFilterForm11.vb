@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private WithEvents CategoryCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Private WithEvents RunButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents IncludeArchivedCheck As DevExpress.XtraEditors.CheckEdit
-    Private WithEvents ClearButton As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents ClearButton As DevExpress.XtraBars.BarButtonItem
     Private WithEvents StartDateCaption As Label
     Private WithEvents EndDateCaption As Label
     Private WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
@@ -33,8 +33,8 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private WithEvents RegionCaption As DevExpress.XtraEditors.LabelControl
     Private WithEvents StatusCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Private WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
-    Private WithEvents PrintButton As DevExpress.XtraEditors.SimpleButton
-    Private WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents PrintButton As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents ApplyButton As DevExpress.XtraBars.BarButtonItem
     Private WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents GridContextMenu As ContextMenuStrip
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private WithEvents SortDescMenuItem As ToolStripMenuItem
     Private WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
     Private WithEvents FilterMenuItem As ToolStripMenuItem
-    Private WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
     Private WithEvents ExportLabel As DevExpress.XtraEditors.LabelControl
     Private WithEvents CustomerLookUp As DevExpress.XtraEditors.LookUpEdit
     Private WithEvents ExcelButton As DevExpress.XtraEditors.SimpleButton
