@@ -12,6 +12,11 @@ Partial Public NotInheritable Class MainForm4
     Private CheckedRowCount As Integer
     Public xGrids As Boolean = False
     Private sbjDesigns As String
+    ''' <summary>
+    ''' Set by the batch form this list opens (BatchProcessForm3, BatchSelectForm) around its reloads of
+    ''' the list. No code of this form reads them.
+    ''' </summary>
+    Public IsReloading, KeepSelectedRow, SuppressBulkPaint, axpd, bCallFromSisaCostumStok As Boolean
 
     ''' <summary>
     ''' All parameters are optional. A caller passing none gets every listed item visible,
@@ -37,11 +42,11 @@ Partial Public NotInheritable Class MainForm4
         ' Each show flag sets the visibility of exactly one bar item, through the same
         ' Boolean-to-visibility mapping. The flag-to-item pairs are fixed here, so reordering the
         ' parameters changes which item each caller hides.
-        Me.FilterItem.Visibility = GridHelper.BoolToIndex(showFilter)
+        Me.GetFilterItem.Visibility = GridHelper.BoolToIndex(showFilter)
         Me.FirstCheckItem.Visibility = GridHelper.BoolToIndex(showprint)
         Me.FourthCheckItem.Visibility = GridHelper.BoolToIndex(ShowAutofmr)
         Me.SecondCheckItem.Visibility = GridHelper.BoolToIndex(showcopy)
-        Me.SearchItem.Visibility = GridHelper.BoolToIndex(Searchshow)
+        Me.GetSearchItem.Visibility = GridHelper.BoolToIndex(Searchshow)
         Me.SixthCheckItem.Visibility = GridHelper.BoolToIndex(showExport)
         Me.FifthCheckItem.Visibility = GridHelper.BoolToIndex(ShowReset)
         ' showSet alone decides whether more than one row or cell can be selected at once.
