@@ -91,7 +91,7 @@ Public NotInheritable Class BatchEditForm
             scripts.Add("" + SqlLiteral(selectedValue) + "'  where ayas='" + SqlLiteral(dest) + "'")
             scripts.Add("" + SqlLiteral(selectedValue) + "" + SqlLiteral(dest) + "'")
             DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().bpbj(Nothing, Nothing)
+            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -104,7 +104,7 @@ Public NotInheritable Class BatchEditForm
             scripts.Add("" + SqlLiteral(selectedValue) + "'  where ayas='" + SqlLiteral(dest) + "'")
             scripts.Add("" + SqlLiteral(selectedValue) + "" + SqlLiteral(dest) + "'")
             DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().bpbj(Nothing, Nothing)
+            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -149,7 +149,7 @@ Public NotInheritable Class BatchEditForm
             Else
                 DataAccess2.ExecuteWithStatus(sql, 100, True, True, True)
             End If
-            If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().aqxw(Nothing, Nothing)
+            If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

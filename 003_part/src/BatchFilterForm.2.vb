@@ -77,13 +77,13 @@ Partial Public NotInheritable Class BatchFilterForm
             ItemCombo3.Tag = CallerVerifier.GetString2(-1143542463)
             GridHelper.BindCheckedComboBoxToQuery(ItemCombo3, CStr(ItemCombo3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144673502))
 
-            cmbFornitori.Tag = CallerVerifier.GetString2(-1143542060)
-            GridHelper.BindCheckedComboBoxToQuery(cmbFornitori, CStr(cmbFornitori.Tag), CallerVerifier.GetString2(-1143594682), CallerVerifier.GetString2(-1143594682))
+            ItemCombo2.Tag = CallerVerifier.GetString2(-1143542060)
+            GridHelper.BindCheckedComboBoxToQuery(ItemCombo2, CStr(ItemCombo2.Tag), CallerVerifier.GetString2(-1143594682), CallerVerifier.GetString2(-1143594682))
 
             ' CheckAll must come after binding, since it can only check items that already exist.
             ItemCombo1.CheckAll()
             ItemCombo3.CheckAll()
-            cmbFornitori.CheckAll()
+            ItemCombo2.CheckAll()
 
             BookingRules.LoadLegendItems()
             ' Only the descriptions are kept. The lookup's single column serves as both display
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class BatchFilterForm
         End If
     End Sub
 
-    Private Sub OnOpenFirstChildFormClicked(sender As Object, e As EventArgs)
+    Private Sub OnOpenFirstChildFormClicked(sender As Object, e As EventArgs) Handles ActionButton10.Click
         ' The button stays disabled while the form is found or created, so a second click cannot
         ' open a duplicate.
         ActionButton10.Enabled = False
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class BatchFilterForm
         ActionButton10.Enabled = True
     End Sub
 
-    Private Sub OnOpenSecondChildFormClicked(sender As Object, e As EventArgs)
+    Private Sub OnOpenSecondChildFormClicked(sender As Object, e As EventArgs) Handles ActionButton12.Click
         ActionButton12.Enabled = False
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143594489)) Then
             Dim frm As New DataEntryForm4(2, String.Empty, String.Empty)
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class BatchFilterForm
         ActionButton12.Enabled = True
     End Sub
 
-    Private Sub OnOpenThirdChildFormClicked(sender As Object, e As EventArgs)
+    Private Sub OnOpenThirdChildFormClicked(sender As Object, e As EventArgs) Handles ActionButton11.Click
         ActionButton11.Enabled = False
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143594489)) Then
             Dim frm As New DataEntryForm4(3, String.Empty, String.Empty)
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class BatchFilterForm
         ActionButton11.Enabled = True
     End Sub
 
-    Private Sub OnExportFirstReportClicked(sender As Object, e As EventArgs)
+    Private Sub OnExportFirstReportClicked(sender As Object, e As EventArgs) Handles ActionButton6.Click
         ActionButton6.Enabled = False
         FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597375), _
                                                                       CallerVerifier.GetString2(-1143542252) & DataAccess.FalseText & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143595758), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143541788), _
@@ -175,22 +175,22 @@ Partial Public NotInheritable Class BatchFilterForm
         ActionButton6.Enabled = True
     End Sub
 
-    Private Sub OnExportSecondReportClicked(sender As Object, e As EventArgs)
-        btnCustomerSelect.Enabled = False
+    Private Sub OnExportSecondReportClicked(sender As Object, e As EventArgs) Handles ActionButton13.Click
+        ActionButton13.Enabled = False
         FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597382), _
                                                                       CallerVerifier.GetString2(-1143542252) & DataAccess.FalseText & CallerVerifier.GetString2(-1144100262), _
                                                                       True, False, True, False)
-        btnCustomerSelect.Enabled = True
+        ActionButton13.Enabled = True
     End Sub
 
-    Private Sub OnRunPlainReportClicked(sender As Object, e As EventArgs)
+    Private Sub OnRunPlainReportClicked(sender As Object, e As EventArgs) Handles ActionButton15.Click
         ActionButton15.Enabled = False
         FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597375), _
                                                                       String.Empty, False, False, False, True)
         ActionButton15.Enabled = True
     End Sub
 
-    Private Sub OnRunFilteredReportClicked(sender As Object, e As EventArgs)
+    Private Sub OnRunFilteredReportClicked(sender As Object, e As EventArgs) Handles ActionButton14.Click
         ActionButton14.Enabled = False
         FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597382), _
                                                                       String.Empty, True, False, True, False)

@@ -76,7 +76,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 Next
                 myTrans.Commit()
                 ' Refresh happens only after a successful commit.
-                ServiceRegistry.GetSlot51().RefreshData()
+                ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 ' Rolls back every update made in earlier passes, not just the failing one.
@@ -109,7 +109,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                     cmd.ExecuteNonQuery()
                 Next
                 myTrans.Commit()
-                ServiceRegistry.GetSlot51().RefreshData()
+                ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 myTrans.Rollback()
@@ -163,7 +163,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 ' Only one statement runs here, so the command is never reused and no
                 ' Parameters.Clear is needed.
                 myTrans.Commit()
-                ServiceRegistry.GetSlot51().RefreshData()
+                ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 myTrans.Rollback()
@@ -190,7 +190,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 cmd.Parameters.AddWithValue("@idthuoc", Convert.ToString(FourthLookup.EditValue))
                 cmd.ExecuteNonQuery()
                 myTrans.Commit()
-                ServiceRegistry.GetSlot51().RefreshData()
+                ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 myTrans.Rollback()

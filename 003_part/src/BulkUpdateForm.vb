@@ -69,7 +69,7 @@ Public NotInheritable Class BulkUpdateForm
                     sqlcmd.ExecuteNonQuery()
                 Next
                 sqltrans.Commit()
-                Call ServiceRegistry.GetSlot50().aggiorna_griglia_aziende()
+                Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 sqltrans.Rollback()
@@ -97,7 +97,7 @@ Public NotInheritable Class BulkUpdateForm
                     oldbcmd.ExecuteNonQuery()
                 Next
                 oldbtrans.Commit()
-                Call ServiceRegistry.GetSlot50().aggiorna_griglia_aziende()
+                Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 oldbtrans.Rollback()
@@ -159,7 +159,7 @@ Public NotInheritable Class BulkUpdateForm
                 sqlcmd.CommandText = DataAccess.ControlTypeName
                 sqlcmd.ExecuteNonQuery()
                 sqltrans.Commit()
-                Call ServiceRegistry.GetSlot50().aggiorna_griglia_aziende()
+                Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 sqltrans.Rollback()
@@ -185,7 +185,7 @@ Public NotInheritable Class BulkUpdateForm
                 oldbcmd.CommandText = DataAccess.ControlTypeName
                 oldbcmd.ExecuteNonQuery()
                 oldbtrans.Commit()
-                Call ServiceRegistry.GetSlot50().aggiorna_griglia_aziende()
+                Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 oldbtrans.Rollback()

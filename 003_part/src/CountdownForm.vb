@@ -35,8 +35,8 @@ Public NotInheritable Class CountdownForm
             ' 6 and displays 14.
             scanCount = scanCount + 1
             LicenseManager.StoreSecondaryCount(scanCount)
-            HintLabel.Text = "Nombre d'analyses effectuées avec succès".Translate
-            SecondHintLabel.Text = "suite...".Translate
+            HintLabel.Text = TranslationModule.Translate("Nombre d'analyses effectuées avec succès")
+            SecondHintLabel.Text = TranslationModule.Translate("suite...")
             ' A count above 20 shows a negative number.
             CountdownLabel.Text = (20 - scanCount).ToString
         Catch ex As Exception

@@ -21,22 +21,22 @@ Public NotInheritable Class CryptoForm
             ' Whitespace-only input counts as empty. The trimmed value is used only for this test;
             ' the untrimmed text is what gets passed on.
             If NameTextBox.Text.Trim.Length = 0 Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Please select Class Name"), TranslationModule.Translate(mMainTitle), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Please select Class Name"), TranslationModule.Translate(Text), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' Checked after the class name, so only one missing value is reported per click.
             If KeyTextBox.Text.Trim.Length = 0 Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Please select Property Usage"), TranslationModule.Translate(mMainTitle), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Please select Property Usage"), TranslationModule.Translate(Text), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                 Exit Sub
             End If
             If IO.File.Exists(FileTextBox.Text) = False Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("File {0} not found"), FileTextBox.Text), TranslationModule.Translate(mMainTitle), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("File {0} not found"), FileTextBox.Text), TranslationModule.Translate(Text), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
             End If
 
 
             AppHelper.ReplaceTextInFile(FileTextBox.Text, NameTextBox.Text, KeyTextBox.Text, True)
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(mMainTitle), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(Text), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
