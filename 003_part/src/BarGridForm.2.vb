@@ -71,8 +71,8 @@ Partial Public NotInheritable Class BarGridForm
 
       Me.comboBarEditItem.EditValue = TranslationModule.Translate(CallerVerifier.GetString2(-1144151532))
 
-      Me.GridView1.OptionsBehavior.Editable = False 'View'deki GridView'un düzenlenebilirliğini kapatıyor
-      Me.GridView1.OptionsFind.HighlightFindResults = True
+      Me.GridView_notepad_events.OptionsBehavior.Editable = False 'View'deki GridView'un düzenlenebilirliğini kapatıyor
+      Me.GridView_notepad_events.OptionsFind.HighlightFindResults = True
       Me.viewOptionItem1.Checked = True
       Me.viewOptionItem2.Checked = True
 
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class BarGridForm
       ToggleMultiSelect(Nothing, Nothing)
 
       ' Registers the check editor with the grid so its columns can use it.
-      Me.GridControl1.RepositoryItems.Add(Me._checkEditRepository)
+      Me.grid_control_notepad_events.RepositoryItems.Add(Me._checkEditRepository)
 
 
       ' The stored setting defaults to 0 when missing. CLng throws on a non-numeric stored value,
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class BarGridForm
       FormLauncher.LastTicks = CLng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142442177), 0))
       Me.EditValueItem.EditValue = FormLauncher.LastTicks
 
-      GridHelper.LoadGridLayoutForForm(Me, Me.GridView1)
+      GridHelper.LoadGridLayoutForForm(Me, Me.GridView_notepad_events)
 
     Catch ex As Exception
       ' Any load error is shown as an alert for 10000 ms (10 seconds) and the form stays open.

@@ -28,23 +28,23 @@ Partial Public NotInheritable Class BarGridForm
 
             ' Binding must run before any column work below, because the columns only exist once
             ' the data has been bound.
-            DataAccess2.BindGridFromCode(grid, _resolvedText)
+            DataAccess2.BindGridFromCode(grid_control_notepad_events, _resolvedText)
 
-            GridHelper.ApplyColumnWidths(grid, gridV, Me, _idValue, False, False)
+            GridHelper.ApplyColumnWidths(grid_control_notepad_events, GridView_notepad_events, Me, _idValue, False, False)
 
-            GridHelper.FixColumns(grid, gridV, _defaultLayoutPath)
+            GridHelper.FixColumns(grid_control_notepad_events, GridView_notepad_events, _defaultLayoutPath)
             '-----Thay dổi Combobox
-            gridV.Columns(CallerVerifier.GetString2(-1142669132)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1142669201)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142669132)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142669201)).ColumnEdit = _checkEditRepository
 
             ColorColumnPink(CallerVerifier.GetString2(-1142669132))
             ColorColumnPink(CallerVerifier.GetString2(-1142669201))
 
             'back color
-            gridV.Columns(CallerVerifier.GetString2(-1142669242)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1142669301)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1142668802)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1142668889)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142669242)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142669301)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142668802)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142668889)).ColumnEdit = _checkEditRepository
 
             ColorColumnSkyBlue(CallerVerifier.GetString2(-1142669242))
             ColorColumnSkyBlue(CallerVerifier.GetString2(-1142669301))
@@ -52,10 +52,10 @@ Partial Public NotInheritable Class BarGridForm
             ColorColumnSkyBlue(CallerVerifier.GetString2(-1142668889))
 
             'check gop
-            gridV.Columns(CallerVerifier.GetString2(-1142668952)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1142668967)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1143380662)).ColumnEdit = _checkEditRepository
-            gridV.Columns(CallerVerifier.GetString2(-1143380735)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142668952)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1142668967)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1143380662)).ColumnEdit = _checkEditRepository
+            GridView_notepad_events.Columns(CallerVerifier.GetString2(-1143380735)).ColumnEdit = _checkEditRepository
 
             ColorColumnGray(CallerVerifier.GetString2(-1142668952))
             ColorColumnGray(CallerVerifier.GetString2(-1142668967))
@@ -64,9 +64,9 @@ Partial Public NotInheritable Class BarGridForm
             ' The footer summaries have their own Try, so a failure here does not stop the green
             ' colouring that follows.
             Try
-                GridHelper.AddFooterSummary(gridV, CallerVerifier.GetString2(-1142669048), String.Empty, 2)
-                GridHelper.AddFooterSummary(gridV, CallerVerifier.GetString2(-1142668563), String.Empty, 2)
-                GridHelper.AddFooterSummary(gridV, CallerVerifier.GetString2(-1142668580), String.Empty, 2)
+                GridHelper.AddFooterSummary(GridView_notepad_events, CallerVerifier.GetString2(-1142669048), String.Empty, 2)
+                GridHelper.AddFooterSummary(GridView_notepad_events, CallerVerifier.GetString2(-1142668563), String.Empty, 2)
+                GridHelper.AddFooterSummary(GridView_notepad_events, CallerVerifier.GetString2(-1142668580), String.Empty, 2)
             Catch
             End Try
             '----- End Thay dổi Combobox
@@ -96,17 +96,17 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
 
     Private Sub ColorColumnGreen(ByVal ctv As String)
-        gridV.Columns(ctv).AppearanceCell.BackColor = Color.LightGreen
+        GridView_notepad_events.Columns(ctv).AppearanceCell.BackColor = Color.LightGreen
     End Sub
     Private Sub ColorColumnGray(ByVal ctv As String)
-        gridV.Columns(ctv).AppearanceCell.BackColor = Color.LightGray
+        GridView_notepad_events.Columns(ctv).AppearanceCell.BackColor = Color.LightGray
     End Sub
     Private Sub ColorColumnSkyBlue(ByVal Name As String)
-        gridV.Columns(Name).AppearanceCell.BackColor = Color.SkyBlue
+        GridView_notepad_events.Columns(Name).AppearanceCell.BackColor = Color.SkyBlue
     End Sub
 
     Private Sub ColorColumnPink(ByVal Name As String)
-        gridV.Columns(Name).AppearanceCell.BackColor = Color.Pink
+        GridView_notepad_events.Columns(Name).AppearanceCell.BackColor = Color.Pink
     End Sub
 
     'Tạo txt tìm kiếm
@@ -114,40 +114,40 @@ Partial Public NotInheritable Class BarGridForm
         ' Clearing AllowFindPanel as well as AlwaysVisible stops the user from reopening the panel
         ' while the bar item is unchecked.
         If barPage3FindControl.Checked Then
-            gridV.OptionsFind.AllowFindPanel = True
-            gridV.OptionsFind.AlwaysVisible = True
-            gridV.ShowFindPanel()
+            GridView_notepad_events.OptionsFind.AllowFindPanel = True
+            GridView_notepad_events.OptionsFind.AlwaysVisible = True
+            GridView_notepad_events.ShowFindPanel()
         Else
-            gridV.OptionsFind.AllowFindPanel = False
-            gridV.OptionsFind.AlwaysVisible = False
-            gridV.HideFindPanel()
+            GridView_notepad_events.OptionsFind.AllowFindPanel = False
+            GridView_notepad_events.OptionsFind.AlwaysVisible = False
+            GridView_notepad_events.HideFindPanel()
         End If
     End Sub
     'Tạo group by box' rất hay
     Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ' The bar item's checked state is the only source for this option, so the two stay in
         ' step.
-        gridV.OptionsView.ShowGroupPanel = barViewGroupbyBox.Checked
+        GridView_notepad_events.OptionsView.ShowGroupPanel = barViewGroupbyBox.Checked
     End Sub
     'Địa filter cho gridview
     Private Sub ToggleAutoFilterRow(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        gridV.OptionsView.ShowAutoFilterRow = barViewFilterBar.Checked
+        GridView_notepad_events.OptionsView.ShowAutoFilterRow = barViewFilterBar.Checked
     End Sub
 
     Private Sub ShowPrintPreview32(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        gridV.ShowPrintPreview()
+        GridView_notepad_events.ShowPrintPreview()
     End Sub
 
     Private Sub ApplyNamedLayout(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
             ' The export only runs when the main view is a GridView. Otherwise it returns quietly,
             ' and export errors are swallowed.
-            Dim ctv As GridView = TryCast(grid.MainView, GridView)
+            Dim ctv As GridView = TryCast(grid_control_notepad_events.MainView, GridView)
             If ctv Is Nothing Then
                 Return
             End If
             ' The file name comes from the bar edit value as typed.
-            GridHelper.ExportGridView(grid, ctv, CStr(barExportFileName.EditValue), False, True)
+            GridHelper.ExportGridView(grid_control_notepad_events, ctv, CStr(comboBarEditItem.EditValue), False, True)
         Catch
         End Try
     End Sub
@@ -164,20 +164,20 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
 
     Private Sub ToggleGridOption(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        GridHelper.SetCustomizationVisible(gridV, ctvMultiSelect.Checked)
+        GridHelper.SetCustomizationVisible(GridView_notepad_events, ctvMultiSelect.Checked)
     End Sub
 
     Private Sub ShowFilterEditor31(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ' The editor opens on the second column, so the grid needs at least two columns.
-        gridV.ShowFilterEditor(gridV.Columns(1))
+        GridView_notepad_events.ShowFilterEditor(GridView_notepad_events.Columns(1))
     End Sub
 
     Private Sub DisableViewOptions(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        GridHelper.SetColumnsVisibility(gridV, False, False, False)
+        GridHelper.SetColumnsVisibility(GridView_notepad_events, False, False, False)
     End Sub
 
     Private Sub EnableViewOptions(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        GridHelper.SetColumnsVisibility(gridV, True, False, False)
+        GridHelper.SetColumnsVisibility(GridView_notepad_events, True, False, False)
     End Sub
 
     Private Sub ToggleMultiSelectMode(ByVal sender As Object, ByVal e As ItemClickEventArgs)
@@ -185,16 +185,16 @@ Partial Public NotInheritable Class BarGridForm
             ' The caption is switched along with the mode, so the bar item names the mode that is
             ' now active.
             ctvMultiSelect.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
-            gridV.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
+            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
             ctvMultiSelect.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144307604))
-            gridV.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
     End Sub
 
     Private Sub ToggleMultiSelect(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ' Without MultiSelect, the row or cell mode chosen above has no effect on selection.
-        gridV.OptionsSelection.MultiSelect = barPage3MultiSelect.Checked
+        GridView_notepad_events.OptionsSelection.MultiSelect = barPage3MultiSelect.Checked
     End Sub
 
     Public Sub ReloadPreservingFilters(ByVal sender As Object, ByVal e As ItemClickEventArgs)
@@ -203,23 +203,23 @@ Partial Public NotInheritable Class BarGridForm
             Try
                 ' The find text, filters and focused row are captured before the reload because
                 ' rebinding and loading the layout replace them.
-                Dim strText = gridV.FindFilterText, FilterCriteria = gridV.ActiveFilterCriteria, ActiveFilterString = gridV.ActiveFilterString, RowHandle = gridV.FocusedRowHandle
+                Dim strText = GridView_notepad_events.FindFilterText, FilterCriteria = GridView_notepad_events.ActiveFilterCriteria, ActiveFilterString = GridView_notepad_events.ActiveFilterString, RowHandle = GridView_notepad_events.FocusedRowHandle
                 ShowGridData()
-                GridHelper.LoadGridLayoutForForm(Me, gridV)
-                gridV.FindFilterText = strText
+                GridHelper.LoadGridLayoutForForm(Me, GridView_notepad_events)
+                GridView_notepad_events.FindFilterText = strText
                 ' Clearing the find filter first makes the same text be applied again to the newly
                 ' loaded rows.
-                gridV.ApplyFindFilter(Nothing)
-                gridV.ApplyFindFilter(strText)
-                gridV.ActiveFilterCriteria = FilterCriteria
+                GridView_notepad_events.ApplyFindFilter(Nothing)
+                GridView_notepad_events.ApplyFindFilter(strText)
+                GridView_notepad_events.ActiveFilterCriteria = FilterCriteria
                 ' The filter string is assigned after the criteria, so the string is the value
                 ' that ends up in effect.
-                gridV.ActiveFilterString = ActiveFilterString
+                GridView_notepad_events.ActiveFilterString = ActiveFilterString
                 'chuyen doi dang loc or va du lieu trong co'
-                gridV.GuessAutoFilterRowValuesFromFilter()
+                GridView_notepad_events.GuessAutoFilterRowValuesFromFilter()
                 ' The row is restored by handle, not by record. If rows were added or removed, the
                 ' same handle can point at a different record.
-                gridV.FocusedRowHandle = RowHandle
+                GridView_notepad_events.FocusedRowHandle = RowHandle
             Catch ex As Exception
                 ' Errors inside the reload show as an alert for 10000 ms (10 seconds). The outer
                 ' Finally still closes the overlay.
@@ -231,21 +231,21 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
 
     Private Sub ToggleColumnAutoWidth(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        gridV.OptionsView.ColumnAutoWidth = barPage3AutoWidth.Checked
+        GridView_notepad_events.OptionsView.ColumnAutoWidth = barPage3AutoWidth.Checked
     End Sub
 
     Private Sub OpenRecordDetail(ByVal sender As Object, ByVal e As EventArgs)
         Try
             ' With no focused data row, this throws. The empty Catch means nothing opens.
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             ' The first column of the row is taken as the record key passed to the child form.
-            FormLauncher.OpenGridChildForm(CType(AppHost.AppHost.AppHost(), XtraForm), CInt(row(0)), grid, String.Empty, Nothing, False, Nothing, gridV)
+            FormLauncher.OpenGridChildForm(CType(AppHost.AppHost.AppHost(), XtraForm), CInt(row(0)), grid_control_notepad_events, String.Empty, Nothing, False, Nothing, GridView_notepad_events)
         Catch
         End Try
     End Sub
 
     Private Sub ToggleFooter(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        gridV.OptionsView.ShowFooter = barPage3ShowFooter.Checked
+        GridView_notepad_events.OptionsView.ShowFooter = barPage3ShowFooter.Checked
     End Sub
 
     Private Sub OpenLookupDialog(sender As Object, e As EventArgs)
@@ -269,8 +269,8 @@ Partial Public NotInheritable Class BarGridForm
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' Every selected row is posted by its key column. Errors stop the loop and are
                 ' swallowed, which also skips the reload.
-                For sd = 0 To gridV.SelectedRowsCount - 1
-                    Dim row As DataRow = gridV.GetDataRow(gridV.GetSelectedRows()(sd))
+                For sd = 0 To GridView_notepad_events.SelectedRowsCount - 1
+                    Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.GetSelectedRows()(sd))
                     PostingService.PostAsync(CInt(row(CallerVerifier.GetString2(-1144101327))), False, True)
                 Next sd
                 ' The reload runs once after all rows are posted and keeps the user's find text
@@ -307,11 +307,11 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub ResetViewState(sender As Object, e As EventArgs) Handles Me.Shown
         ' This runs once the form is first shown, after the grid exists.
-        GridHelper.ToggleFindPanel(gridV)
+        GridHelper.ToggleFindPanel(GridView_notepad_events)
     End Sub
 
     Private Sub OpenOwnedChildForm(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        Dim lF As New GridLayoutForm(Me, gridV)
+        Dim lF As New GridLayoutForm(Me, GridView_notepad_events)
         ' As an owned form, the layout window stays above this form and closes when this form
         ' closes.
         AddOwnedForm(lF)
@@ -319,16 +319,16 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
 
     Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs)
-        gridV.SelectAll()
+        GridView_notepad_events.SelectAll()
     End Sub
 
     Private Sub ClearRowSelection(ByVal sender As Object, ByVal e As EventArgs)
-        gridV.ClearSelection()
+        GridView_notepad_events.ClearSelection()
     End Sub
 
     Private Sub OpenRecordEditor(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             ' The record is opened by the same key column that deletion and the lookup actions
             ' use, not by the first column.
             FormLauncher.OpenEntityDetail(Me, CInt(row(CallerVerifier.GetString2(-1144101327))))
@@ -338,7 +338,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunPrimaryAction(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             ' The key of the focused row is appended to the query text, and the query runs with a
             ' 30-second timeout. This action and the next one open the result without checking for
             ' zero.
@@ -350,7 +350,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunSecondaryAction(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143388405) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             FormLauncher.OpenLookUpSearchGrid(Me, rowIndex, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, CallerVerifier.GetString2(-1144101327), Nothing)
         Catch
@@ -359,7 +359,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunTertiaryAction(sender As Object, e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143387907) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             ' An Integer compared to Nothing is compared to 0, so a query result of 0 is treated
             ' as "not found" and shows the alert for 10 seconds.
@@ -374,7 +374,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunQuaternaryAction(sender As Object, e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143388611) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             ' As above, 0 means no related record. Only a non-zero key opens the detail form.
             If rowIndex = Nothing Then
@@ -388,7 +388,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunQuinaryAction(sender As Object, e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143387789) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             ' A result of 0 shows the alert instead of opening the detail form.
             If rowIndex = Nothing Then
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunSenaryAction(sender As Object, e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143387497) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             ' A result of 0 shows the alert instead of opening the detail form.
             If rowIndex = Nothing Then
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunSeptenaryAction(sender As Object, e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143386669) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             ' A result of 0 shows the alert instead of opening the detail form.
             If rowIndex = Nothing Then
@@ -430,7 +430,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub RunOctonaryAction(sender As Object, e As EventArgs)
         Try
-            Dim row As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
+            Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             Dim rowIndex As Integer = DataAccess.QueryIntOnConnection(CallerVerifier.GetString2(-1143386382) & row(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             ' A result of 0 shows the alert instead of opening the detail form.
             If rowIndex = Nothing Then

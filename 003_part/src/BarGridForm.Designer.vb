@@ -896,6 +896,33 @@ Partial Class BarGridForm
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        ' Bar items that the code of the other pieces uses and no designer piece creates, on the main
+        ' menu bar, each check item starting the handler that reads it.
+        Me.ctvMultiSelect = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3FindControl = New DevExpress.XtraBars.BarCheckItem()
+        Me.barViewGroupbyBox = New DevExpress.XtraBars.BarCheckItem()
+        Me.barViewFilterBar = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3MultiSelect = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3AutoWidth = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3ShowFooter = New DevExpress.XtraBars.BarCheckItem()
+        Me.viewOptionItem1 = New DevExpress.XtraBars.BarCheckItem()
+        Me.viewOptionItem2 = New DevExpress.XtraBars.BarCheckItem()
+        Me.BarItem17 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem19 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem20 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem21 = New DevExpress.XtraBars.BarButtonItem()
+        Me.comboBarEditItem = New DevExpress.XtraBars.BarEditItem()
+        Me.comboBarEditItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        AddHandler Me.barPage3FindControl.CheckedChanged, AddressOf ToggleFindPanel
+        AddHandler Me.barViewGroupbyBox.CheckedChanged, AddressOf ToggleGroupPanel
+        AddHandler Me.barViewFilterBar.CheckedChanged, AddressOf ToggleAutoFilterRow
+        AddHandler Me.ctvMultiSelect.CheckedChanged, AddressOf ToggleMultiSelectMode
+        AddHandler Me.barPage3MultiSelect.CheckedChanged, AddressOf ToggleMultiSelect
+        AddHandler Me.barPage3AutoWidth.CheckedChanged, AddressOf ToggleColumnAutoWidth
+        AddHandler Me.barPage3ShowFooter.CheckedChanged, AddressOf ToggleFooter
+        Me.MainMenuBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.ctvMultiSelect, Me.barPage3FindControl, Me.barViewGroupbyBox, Me.barViewFilterBar,
+            Me.barPage3MultiSelect, Me.barPage3AutoWidth, Me.barPage3ShowFooter, Me.viewOptionItem1, Me.viewOptionItem2, Me.BarItem17, Me.BarItem19, Me.BarItem20,
+            Me.BarItem21, Me.comboBarEditItem})
     End Sub
 
 End Class

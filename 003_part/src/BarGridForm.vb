@@ -202,4 +202,18 @@ Partial Public NotInheritable Class BarGridForm
         MyBase.Dispose(disposing)
     End Sub
 
+    Friend WithEvents ctvMultiSelect As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3FindControl As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barViewGroupbyBox As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barViewFilterBar As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3MultiSelect As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3AutoWidth As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3ShowFooter As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents viewOptionItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents viewOptionItem2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarItem19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarItem20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarItem21 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents comboBarEditItem As DevExpress.XtraBars.BarEditItem
 End Class
