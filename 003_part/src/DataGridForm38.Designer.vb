@@ -106,7 +106,7 @@ Partial Class DataGridForm38
 		Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ColumnsCheckItem, Me.DeleteItem, Me.ShowFindPanelItem, Me.PrintPreviewItem, Me.RefreshItem, Me.ShowAutoFilterItem, Me.LastSavedItem, Me.SaveItem, Me.PrintItem, Me.AddItem, Me.ExportItem, Me.CopyItem, Me.CaptionItem, Me.StatusItem})
 		Me.BarManager1.MainMenu = Me.MainBar
 		Me.BarManager1.MaxItemId = 20
-		CType(Me.BarManager1, DevExpress.XtraEditors.Container.ComponentEditorContainer).RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.TextEditRepository})
+		Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.TextEditRepository})
 		Me.BarManager1.StatusBar = Me.StatusBar
 		'
 		'MainBar

@@ -60,6 +60,7 @@ namespace DevExpress.XtraCharts
     public class ValueDataMemberCollection : Collection<string>
     {
         public void AddRange(string[] members) { Clear(); foreach (var m in members) Add(m); }
+        public void AddRange(string member) { AddRange(new[] { member }); }
     }
 
     public class SeriesPoint
