@@ -245,4 +245,12 @@ Partial Public NotInheritable Class DataImportForm
         End Try
     End Function
 
+    ' Releases the loaded tables when the form closes; no piece held it.
+    Private Sub DisposeTables(ByVal tables As List(Of DataTable))
+        For Each table As DataTable In tables
+            If table IsNot Nothing Then table.Dispose()
+        Next
+        tables.Clear()
+    End Sub
+
 End Class

@@ -38,8 +38,8 @@ Partial Public NotInheritable Class DataImportForm
                 Return False
             End If
             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537136), FileGridView, Nothing, String.Empty, False)
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537195) & SourceFileBox.Text, FileGridView, Nothing, String.Empty, False)
-            If Not ImportTablesWithLinks(SourceFileBox.Text, SourceTables, AllTables, String.Empty, String.Empty) Then
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537195) & UserBox.Text, FileGridView, Nothing, String.Empty, False)
+            If Not ImportTablesWithLinks(UserBox.Text, SourceTables, AllTables, String.Empty, String.Empty) Then
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142536814), FileGridView, Nothing, String.Empty, False)
                 Return False
             End If
@@ -123,8 +123,8 @@ Partial Public NotInheritable Class DataImportForm
                 Return False
             End If
             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537136), FileGridView, Nothing, String.Empty, False)
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537195) & SourceFileBox.Text, FileGridView, Nothing, String.Empty, False)
-            If Not ImportTablesWithLinks(SourceFileBox.Text, SourceTables, AllTables, String.Empty, String.Empty) Then
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537195) & UserBox.Text, FileGridView, Nothing, String.Empty, False)
+            If Not ImportTablesWithLinks(UserBox.Text, SourceTables, AllTables, String.Empty, String.Empty) Then
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142536814), FileGridView, Nothing, String.Empty, False)
                 Return False
             End If
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class DataImportForm
                     ' the already open form is kept, and this run's reportTable is not shown in
                     ' it.
                     If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1142532540)) = False Then
-                        viewer = New GridViewerForm(reportTable, CallerVerifier.GetString2(-1142532575), 500, 500, String.Empty, True, True, True, SourceFileBox.Text)
+                        viewer = New GridViewerForm(reportTable, CallerVerifier.GetString2(-1142532575), 500, 500, String.Empty, True, True, True, UserBox.Text)
                         AddOwnedForm(viewer)
                         viewer.Show()
                     End If
@@ -382,7 +382,7 @@ Partial Public NotInheritable Class DataImportForm
     End Function
 
     Private Sub HideWaitPanel(sender As Object, e As EventArgs)
-        BusyIndicator.Visible = False
+        LoadProgress.Visible = False
     End Sub
 
     Private Sub OpenResultViewer(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -405,7 +405,7 @@ Partial Public NotInheritable Class DataImportForm
     Private Sub OnReportCompareClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         StartTime = Now
         WaitPanel.Visible = True
-        BusyIndicator.Visible = True
+        LoadProgress.Visible = True
         Try
             ' Runs before the comparison starts logging into FileGridView.
             GridHelper.BindNoteColumn(FileGrid, FileGridView, False)
@@ -422,7 +422,7 @@ Partial Public NotInheritable Class DataImportForm
 
         Finally
             WaitPanel.Visible = False
-            BusyIndicator.Visible = False
+            LoadProgress.Visible = False
             ConnectBarItem.Enabled = True
         End Try
     End Sub
@@ -432,7 +432,7 @@ Partial Public NotInheritable Class DataImportForm
 
         Try
             WaitPanel.Visible = True
-            BusyIndicator.Visible = True
+            LoadProgress.Visible = True
             GridHelper.BindNoteColumn(FileGrid, FileGridView, False)
 
             ' This handler disables a different bar item than the report handler. Finally restores
@@ -447,7 +447,7 @@ Partial Public NotInheritable Class DataImportForm
 
         Finally
             WaitPanel.Visible = False
-            BusyIndicator.Visible = False
+            LoadProgress.Visible = False
             ClearPasswordBarItem.Enabled = True
         End Try
     End Sub

@@ -24,6 +24,8 @@ Partial Public NotInheritable Class DataImportForm
         Dim Comment As String
         Dim Result As ProcessingState.ColumnBuffers
         Dim Details As String
+        Dim Description As String
+        Dim ExcludedColumns As String
         Dim Caption As String
         Dim Batches As List(Of DataImportForm.ColumnGroup)
     End Structure
@@ -47,18 +49,18 @@ Partial Public NotInheritable Class DataImportForm
     ''' <summary>
     ''' Checks that the chosen file exists, then compares each table's columns with the file, builds
     ''' insert scripts for the shared columns and runs them against the file. On every exit,
-    ''' including early returns, the Finally block re-enables StartButton and hides the wait panel.
+    ''' including early returns, the Finally block re-enables ConnectButton and hides the wait panel.
     ''' </summary>
     Private Sub RunImport(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If Not File.Exists(SourcePathBox.Text) Then
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537450) & SourcePathBox.Text, FileGridView, Nothing, String.Empty, False)
+            If Not File.Exists(PathBox.Text) Then
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537450) & PathBox.Text, FileGridView, Nothing, String.Empty, False)
                 Return
             End If
 
             ' Refresh paints the wait panel before the long loop blocks the UI thread.
             WaitPanel.Visible = True
-            WaitMessage.Visible = True
+            WaitPanel.Visible = True
             Refresh()
 
             Dim target As New ProcessingState.ColumnLists
@@ -91,7 +93,7 @@ Partial Public NotInheritable Class DataImportForm
                 ' Both lists are sorted the same way, so the names present on both sides come out
                 ' in the same order in the column list and the aliased list.
                 targetColumns.Sort()
-                source = DataAccess2.GetTableMetadata(tableName, SourcePathBox.Text, String.Empty)
+                source = DataAccess2.GetTableMetadata(tableName, PathBox.Text, String.Empty)
                 If source.Columns Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
@@ -136,9 +138,9 @@ Partial Public NotInheritable Class DataImportForm
                 Application.DoEvents()
                 LoadProgress.PerformStep()
                 LoadProgress.Update()
-                ' DoEvents lets other handlers run. If WaitMessage was hidden meanwhile, the
+                ' DoEvents lets other handlers run. If WaitPanel was hidden meanwhile, the
                 ' import stops without running anything.
-                If WaitMessage.Visible = False Then Exit Sub
+                If WaitPanel.Visible = False Then Exit Sub
             Next
 
             If PendingScripts.Count > 0 Then
@@ -146,7 +148,7 @@ Partial Public NotInheritable Class DataImportForm
                 ' when there is at least one insert.
                 PendingScripts.AddRange(extraScripts)
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142532288) & PendingScripts.Count.ToString & CallerVerifier.GetString2(-1142098850), FileGridView, Nothing, String.Empty, False)
-                If DataAccess2.RunScriptsWithProgress(Me, PendingScripts, SourcePathBox.Text, String.Empty, LoadProgress, 300, False) Then
+                If DataAccess2.RunScriptsWithProgress(Me, PendingScripts, PathBox.Text, String.Empty, LoadProgress, 300, False) Then
                     GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142098931), 5000)
                 Else
                     GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142098482), 5000)
@@ -156,9 +158,9 @@ Partial Public NotInheritable Class DataImportForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            StartButton.Enabled = True
+            ConnectButton.Enabled = True
             WaitPanel.Visible = False
-            WaitMessage.Visible = False
+            WaitPanel.Visible = False
         End Try
     End Sub
     ''' <summary>
@@ -171,7 +173,7 @@ Partial Public NotInheritable Class DataImportForm
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143096244)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            StatusCaption.Text = CallerVerifier.GetString2(-1142532311)
+            StatusLabel.Text = CallerVerifier.GetString2(-1142532311)
             ' Step is not set here and keeps its current value, which is 1 after RunImport. With
             ' Maximum equal to the count, the last item fills the bar.
             LoadProgress.Properties.Maximum = PendingScripts.Count
@@ -184,7 +186,7 @@ Partial Public NotInheritable Class DataImportForm
                 GridHelper.AddTimestampedLogRow(PendingScripts(i), FileGridView, Nothing, String.Empty, False)
             Next
 
-            StatusCaption.Text = CallerVerifier.GetString2(-1142531872)
+            StatusLabel.Text = CallerVerifier.GetString2(-1142531872)
             LoadProgress.Properties.Maximum = PendingColumnNames.Count
             LoadProgress.Properties.Minimum = 0
             LoadProgress.EditValue = 0

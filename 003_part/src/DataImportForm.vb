@@ -16,6 +16,9 @@ Partial Public NotInheritable Class DataImportForm
     Friend WithEvents groupPanel As DevExpress.XtraEditors.GroupControl
     Friend WithEvents browseDialog As OpenFileDialog
     Friend WithEvents HelpButton2 As DevExpress.XtraEditors.SimpleButton
+    ' The two options the import reads that no piece declares.
+    Friend WithEvents IncludeAllCheck As New DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents UpdateCheck As New DevExpress.XtraEditors.CheckEdit
 
     ''' <summary>
     ''' These three strings are fetched when the form is constructed, before InitializeComponent
