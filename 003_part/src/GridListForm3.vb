@@ -4,6 +4,22 @@ Imports DevExpress.XtraEditors.Repository
 Public NotInheritable Class GridListForm3
 
 #Region "Declarations"
+    ' The table, column and message texts these lines name are not in the source, so each holds
+    ' its own name.
+    Const SolbetorDb As String = "SolbetorDb"
+    Const SolbetorDbEnq As String = "SolbetorDbEnq"
+    Const SolbetorDbDeq As String = "SolbetorDbDeq"
+    Const fAdress As String = "fAdress"
+    Const fAdresn As String = "fAdresn"
+    Const fName As String = "fName"
+    Const fMaloc As String = "fMaloc"
+    Const WindowsFormComports As String = "WindowsFormComports"
+    Const poponrti As String = "poponrti"
+    Const posaptpo As String = "posaptpo"
+    Const delrowsyorsct As String = "delrowsyorsct"
+    Const tyharcat As String = "tyharcat"
+    Const sfTprt As String = "sfTprt"
+    Const quitappBox As String = "quitappBox"
     Dim lookUpSource As DevExpress.XtraEditors.LookUpEdit
     Dim tableName As String = SolbetorDb
     Dim columnLists As ProcessingState.ColumnLists = New ProcessingState.ColumnLists
