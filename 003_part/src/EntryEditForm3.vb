@@ -86,7 +86,7 @@ Partial Public NotInheritable Class EntryEditForm3
                 reader.Close()
                 reader = Nothing
             Else
-                Dim oleReader As Data.OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If oleReader.HasRows Then
                     oleReader.Read()
                     If AppHelper.IsNullOrEmptyValue(oleReader("RecordLookUp")) Then

@@ -20,6 +20,8 @@ Public NotInheritable Class GridBrowserForm5
     Dim _gView As BaseView
     Dim _gColumn As DevExpress.XtraGrid.Columns.GridColumn
     Dim _ridx As New RepositoryItemLookUpEdit()
+    ' No piece holds this mask: its name asks for the full date and time, the standard "F" pattern.
+    Const DateFormatFull As String = "F"
     Dim _rDateEdit As New DevExpress.XtraEditors.Repository.RepositoryItemDateEdit() With {
         .EditMask = DateFormatFull,
         .VistaEditTime = DefaultBoolean.True,

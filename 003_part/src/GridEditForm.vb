@@ -289,7 +289,7 @@ Public NotInheritable Class GridEditForm
             ' re-enables it.
             SaveItem.Enabled = False
 
-            If GridHelper.SaveGridChanges(Me,
+            If GridHelper.SaveModifiedGridRows(Me,
                                           DataView,
                                           _tableName,
                                           _selectSql,

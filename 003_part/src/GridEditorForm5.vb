@@ -130,7 +130,7 @@ Public NotInheritable Class GridEditorForm5
         ' If any of these columns is missing, the exception skips all the settings that follow it.
         Try
 
-            GridView.Columns(GridViewColumn).Visible = False
+            GridView.Columns(parm_record_id).Visible = False
 
             GridView.Columns(My.Resources.x_nama_pengguna).Width = 50
             GridView.Columns(My.Resources.x_kata_laluan_pengguna).Width = 200
@@ -164,7 +164,7 @@ Public NotInheritable Class GridEditorForm5
 
             v_filter = My.Resources.x_isrecordID & v_type
             v_field = My.Resources.x_record_id
-            v_value = GridViewColumn
+            v_value = parm_record_id
             v_modeltble = DataAccess.JoinNonEmpty(v_filter, v_field, v_value)
 
             myModulGrid()
@@ -382,7 +382,7 @@ Public NotInheritable Class GridEditorForm5
 
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
-            If view.FocusedColumn.FieldName = GridViewColumn Then
+            If view.FocusedColumn.FieldName = parm_record_id Then
 
                 If TypeOf view.ActiveEditor Is DevExpress.XtraEditors.SearchLookUpEdit Then
 

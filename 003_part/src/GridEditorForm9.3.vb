@@ -42,8 +42,8 @@ Partial Public NotInheritable Class GridEditorForm9
                 Me.Close()
             End If
 
-            GridHelper.AddDefaultComboItems(CType(ListTypeItem.Edit, RepositoryItemComboBox))
-            ListTypeItem.EditValue = TranslationModule.Translate(CallerVerifier.GetString2(-1144151198))
+            GridHelper.AddDefaultComboItems(CType(ZoomEditItem.Edit, RepositoryItemComboBox))
+            ZoomEditItem.EditValue = TranslationModule.Translate(CallerVerifier.GetString2(-1144151198))
 
             FormLauncher.RestoreFormBounds(Me, 1100, 850)
 
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class GridEditorForm9
 
     Private Sub ToggleFindPanel(sender As Object, e As ItemClickEventArgs)
 
-        If FindPanelItem.Checked Then
+        If ViewFilterMenuItem.Checked Then
             DataGridView.OptionsFind.AllowFindPanel = True
             DataGridView.OptionsFind.AlwaysVisible = True
             DataGridView.ShowFindPanel()

@@ -64,7 +64,7 @@ Partial Public NotInheritable Class GridEditorForm9
     End Sub
 
     Private Sub ToggleAutoColumnWidth(sender As Object, e As ItemClickEventArgs)
-        Me.DataGridView.OptionsView.ColumnAutoWidth = Me.ColumnAutoWidthCheckItem.Checked
+        Me.DataGridView.OptionsView.ColumnAutoWidth = Me.ViewColumnsMenuItem.Checked
     End Sub
 
     Private Sub OpenThirdLinkedRecord(sender As Object, e As EventArgs)
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class GridEditorForm9
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(Me.DataGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
 
-            If Not view Is Nothing Then GridHelper.ExportGridView(Me.DataGrid, view, CStr(Me.FilterTextEditItem.EditValue), False, True)
+            If Not view Is Nothing Then GridHelper.ExportGridView(Me.DataGrid, view, CStr(Me.ZoomEditItem.EditValue), False, True)
         Catch
         End Try
     End Sub
@@ -199,9 +199,9 @@ Partial Public NotInheritable Class GridEditorForm9
 #Region "Az eszköztár frissítése (Kijelölés változáskor)"
     Private Sub UpdateSelectionCaption(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs)
         If Me.DataGridView.SelectedRowsCount < 2 Then
-            Me.SelectionCountItem.Caption = String.Empty
+            Me.StatusCountItem.Caption = String.Empty
         Else
-            Me.SelectionCountItem.Caption = String.Format(CallerVerifier.GetString2(-1144885193), Me.DataGridView.SelectedRowsCount)
+            Me.StatusCountItem.Caption = String.Format(CallerVerifier.GetString2(-1144885193), Me.DataGridView.SelectedRowsCount)
         End If
     End Sub
 #End Region

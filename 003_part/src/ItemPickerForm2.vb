@@ -153,24 +153,24 @@ Public Class ItemPickerForm2
                 ProcessingState.PrimaryLayout.bandbl_KhachHangID = CInt(CheckedBbtt.Tag)
                 ProcessingState.PrimaryLayout.bandbl_KhachHang = CheckedBbtt.Text
 
-                Call ServiceRegistry.GetSlot95().HoaDonChungTu_Vendor_Item()
-                Call ServiceRegistry.GetSlot95().HoaDonChungTu_Vendor_Vat()
+                Call ServiceRegistry.GetSlot95().LoadOpeningBalance()
+                Call ServiceRegistry.GetSlot95().ShowSummaryText()
 
             ElseIf mItemCode = 2 Then
 
                 ProcessingState.PrimaryLayout.bandbl_ContainerID = CInt(CheckedBbtt.Tag)
                 ProcessingState.PrimaryLayout.bandbl_Container = CheckedBbtt.Text
 
-                Call ServiceRegistry.GetSlot95().HoaDonChungTu_Vendor_Container()
-                Call ServiceRegistry.GetSlot95().HoaDonChungTu_Vendor_Vat()
+                Call ServiceRegistry.GetSlot95().RefreshTotalLabel()
+                Call ServiceRegistry.GetSlot95().ShowSummaryText()
 
             ElseIf mItemCode = 3 Then
 
                 ProcessingState.PrimaryLayout.bandbl_KhoHangID = CInt(CheckedBbtt.Tag)
                 ProcessingState.PrimaryLayout.bandbl_KhoHang = CheckedBbtt.Text
 
-                Call ServiceRegistry.GetSlot95().HoaDonChungTu_Vendor_Kho()
-                Call ServiceRegistry.GetSlot95().HoaDonChungTu_Vendor_Vat()
+                Call ServiceRegistry.GetSlot95().RefreshNameLabel()
+                Call ServiceRegistry.GetSlot95().ShowSummaryText()
 
             End If
 

@@ -400,6 +400,7 @@ namespace DevExpress.XtraReports.UI
         public string DisplayName { get; set; }
         public bool RequestParameters { get; set; } = true;
         public bool ShowPrintMarginsWarning { get; set; } = true;
+        public bool ShowPreviewMarginLines { get; set; } = true;
         public bool ShowPrintStatusDialog { get; set; } = true;
         public string PrinterName { get; set; }
         public Watermark Watermark => PrintingSystem.Watermark;
