@@ -102,7 +102,7 @@ Partial Module PaymentGateway2
 
             ' Result2 provides ProvidersData for every later step. It is used for the request
             ' body, the Viva signature fields, the record text and the final signature check.
-            Result2 = Await RequestProviderSignatureAsync(Timeout2, RetryCount, LineCount, ReadLength, ProxyConfig)
+            Result2 = Await APIE_2_ESKAPE_Noncash_Create_Model(Timeout2, RetryCount, LineCount, ReadLength, ProxyConfig)
             If Not Result2.Result Then
                 If LogMemo IsNot Nothing Then LogMemo.Text = Result2.JSON_Text
                 If ResponseMemo IsNot Nothing Then ResponseMemo.Text = Result2.MessageBack
@@ -172,7 +172,7 @@ Partial Module PaymentGateway2
                         UseProxy = False
                         Exit Try
                     End If
-                    Await SetVisibleAsync(ProxyConfig.POS_1155_NewToken)
+                    Await RefreshCustomerTokenAsync(ProxyConfig.POS_1155_NewToken)
                     If StatusLabel IsNot Nothing Then
                         StatusLabel.Text = CallerVerifier.GetString2(-1144017810)
                         Picture.Image = ImageResources.GetBitmap1162()
@@ -304,7 +304,7 @@ Partial Module PaymentGateway2
 
                         ' Only Status 3 with Result 1 sets UseProxy True. Status 1 or 2 with
                         ' Result 5 is recorded by CustomerReference but still returns False. Every
-                        ' other combination only appends DescribeResultCode to the reply.
+                        ' other combination only appends GetShipmentLabel to the reply.
                         If LastResponse.Status = 3 Then
                             If LastResponse.Result = 1 Then
                                 ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017223)
@@ -365,7 +365,7 @@ Partial Module PaymentGateway2
                                     End If
                                 End If
                             ElseIf ResponseMemo IsNot Nothing Then
-                                ResponseMemo.Text &= DescribeResultCode(LastResponse.Result)
+                                ResponseMemo.Text &= GetShipmentLabel(LastResponse.Result)
                             End If
                         ElseIf LastResponse.Status = 1 Or LastResponse.Status = 2 Then
                             If LastResponse.Result = 5 Then
@@ -401,10 +401,10 @@ Partial Module PaymentGateway2
                                     End If
                                 End If
                             ElseIf ResponseMemo IsNot Nothing Then
-                                ResponseMemo.Text &= DescribeResultCode(LastResponse.Result)
+                                ResponseMemo.Text &= GetShipmentLabel(LastResponse.Result)
                             End If
                         ElseIf ResponseMemo IsNot Nothing Then
-                            ResponseMemo.Text &= DescribeResultCode(LastResponse.Result)
+                            ResponseMemo.Text &= GetShipmentLabel(LastResponse.Result)
                         End If
                     End If
 
