@@ -76,4 +76,6 @@ Partial Public NotInheritable Class PaymentSettingsForm
     Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents AdvancedGroupControl As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SettingsJsonLabel As DevExpress.XtraEditors.LabelControl
 End Class

@@ -33,7 +33,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
                 Exit Sub
             End If
 
-            _reportSource = DataAccess2.GetTableSchema(_deviceKey)
+            _reportSource = DataAccess2.GetTableSchema(_configValue)
             ' Without key columns there is nothing to build the key filter from, so loading stops
             ' here and the form closes.
             If Me._reportSource.KeyColumns Is Nothing Then
@@ -44,26 +44,26 @@ Partial Public NotInheritable Class PaymentSettingsForm
             _pendingKey = CallerVerifier.GetString2(-1144101327)
             ' The version items are added before LoadSettings sets cboVersion.Text.
             FillVersionItems()
-            _formControls = GridHelper.CollectFormControls(Me, _reportSource)
+            _controls = GridHelper.CollectFormControls(Me, _reportSource)
             ' A device-specific value is tried first. If the scalar lookup on it returns 0, a
             ' fixed value is used instead.
-            DataAccess.BaseUrl = "MPL|" & _deviceKey
+            DataAccess.BaseUrl = "MPL|" & _configValue
             If DataAccess2.ExecuteScalarInt(DataAccess.BaseUrl) = 0 Then
                 DataAccess.BaseUrl = CallerVerifier.GetString2(-1144326012)
             End If
 
-            _loadMode = 1
-            _keyFilter = SqlClauseBuilder.BuildArrayValueList(_deviceKey, _reportSource.KeyColumns, True)
+            _recordId = 1
+            _currentCode = SqlClauseBuilder.BuildArrayValueList(_configValue, _reportSource.KeyColumns, True)
             ' This holds one blank string per collected control, so the values line up index by
-            ' index with _formControls.
-            _controlValues = DataAccess.CreateBlankStrings(_formControls.Count)
-            DataAccess2.FillControlsFromReader(_controlValues, _keyFilter, _pendingKey, _loadMode, String.Empty, 10, Nothing)
+            ' index with _controls.
+            _names = DataAccess.CreateBlankStrings(_controls.Count)
+            DataAccess2.FillControlsFromReader(_names, _currentCode, _pendingKey, _recordId, String.Empty, 10, Nothing)
             ' _isLoading is True only while stored values and parsed settings are written into the
             ' controls.
             _isLoading = True
             ' LoadSettings parses txtSettings.Text, so the stored control values must be written
             ' into the form before it runs.
-            GridHelper.FillControlValues(0, Me, _formControls, _controlValues)
+            GridHelper.FillControlValues(0, Me, _controls, _names)
             LoadSettings()
             _isLoading = False
 

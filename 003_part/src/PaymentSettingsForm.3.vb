@@ -332,7 +332,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
     Private Sub OnSubmitSettingsClick(sender As Object, e As ItemClickEventArgs)
         Try
             ' A failed validation returns before anything is changed, including ReferenceNumber.
-            If ValidateEntries() = False Then Exit Sub
+            If ValidateSettings() = False Then Exit Sub
             Dim listx As List(Of String) = New List(Of String)
             ' This captures the JSON shown before the rebuild, so ReferenceNumber holds the
             ' previous settings, not the ones about to be saved.
@@ -340,10 +340,10 @@ Partial Public NotInheritable Class PaymentSettingsForm
             ' The rebuild must come before the save statement is built from the form and its
             ' control list, so the stored JSON matches the current fields.
             BuildSettingsJson()
-            listx.Add(DataAccess2.BuildSaveSql(Me, _tableName, _pendingKey, _reportSource, _controlList, _recordId, Nothing, Nothing, String.Empty, False, String.Empty))
+            listx.Add(DataAccess2.BuildUpdateSql(Me, _configValue, _pendingKey, _reportSource, _controls, _recordId, Nothing, Nothing, String.Empty, False, String.Empty))
             Dim xx As Boolean = DataAccess2.RunScriptsWithProgressAndSql(Me, listx, 30, Nothing, 0, False, Nothing, String.Empty, Nothing, True, String.Empty)
             If xx = True Then
-                ReloadSettings()
+                LoadSettings()
                 ' The flag is compared with 1. When the value is missing, the default False does
                 ' not equal 1 and no notice appears.
                 If DataAccess.SettingsKey.GetValue("QAAAACS_HelpBarcodeClosing", False) = 1 Then GridHelper.ShowWarningNotice(String.Empty)

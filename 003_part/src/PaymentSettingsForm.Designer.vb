@@ -1366,6 +1366,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
         CType(Me.TextEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.XtraTabPage2.ResumeLayout(False)
         CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The advanced group and the settings text's label, which the shortcut reveals with the raw
+        ' settings page; no piece created them.
+        Me.AdvancedGroupControl = New DevExpress.XtraEditors.GroupControl()
+        Me.SettingsJsonLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AdvancedGroupControl.Visible = False
+        Me.SettingsJsonLabel.Visible = False
+        Me.XtraTabPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.AdvancedGroupControl, Me.SettingsJsonLabel})
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

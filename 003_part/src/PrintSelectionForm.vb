@@ -456,9 +456,9 @@ Public NotInheritable Class PrintSelectionForm
 
                 ' Font sizes read from settings go through CSng, which parses using the current
                 ' culture.
-                Me._productLookUp.View.Appearance.HeaderPanel.Font = New Drawing.Font("Tahoma",
+                Me._productLookUp.View.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma",
                                 CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397))))
-                Me._productLookUp.View.Appearance.Row.Font = New Drawing.Font("Tahoma",
+                Me._productLookUp.View.Appearance.Row.Font = New System.Drawing.Font("Tahoma",
                                 CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517827), CallerVerifier.GetString2(-1144033397))))
 
 
@@ -612,9 +612,9 @@ Public NotInheritable Class PrintSelectionForm
     End Sub
     Private Sub FormatGrid(ByVal view As GridView)
         Try
-            Me.viewLines.Appearance.HeaderPanel.Font = New Drawing.Font("Tahoma",
+            Me.viewLines.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma",
                             CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517773), CallerVerifier.GetString2(-1144033904))))
-            Me.viewLines.Appearance.Row.Font = New Drawing.Font("Tahoma",
+            Me.viewLines.Appearance.Row.Font = New System.Drawing.Font("Tahoma",
                             CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517823), CallerVerifier.GetString2(-1144033904))))
             ' Unbound columns are added before hiding and sizing, because those calls refer to
             ' them.

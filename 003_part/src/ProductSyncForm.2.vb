@@ -172,4 +172,6 @@ Partial Public NotInheritable Class ProductSyncForm
     End Function
 
 
+    Friend WithEvents ToggleSwitch10 As DevExpress.XtraEditors.ToggleSwitch
+    Friend WithEvents DeleteProductsCheck As DevExpress.XtraEditors.CheckEdit
 End Class

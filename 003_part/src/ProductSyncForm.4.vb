@@ -9,10 +9,10 @@ Partial Public NotInheritable Class ProductSyncForm
     End Sub
     Private Sub RunSyncWithOverwrite(sender As Object, e As EventArgs)
         DetailTabs.SelectedTabPage = SummaryTab
-        ButtonEx11.Enabled = False
+        AppendLogButton.Enabled = False
         ' The two overwrite handlers differ only in this flag.
         WooCommerceSync.SetGridStateAsync(ResultGridView, True)
-        ButtonEx11.Enabled = True
+        AppendLogButton.Enabled = True
     End Sub
     Private Sub RunSyncWithoutOverwrite(sender As Object, e As EventArgs)
         DetailTabs.SelectedTabPage = SummaryTab
@@ -32,6 +32,14 @@ Partial Public NotInheritable Class ProductSyncForm
         WooCommerceSync.SetGridSelectionAsync(ResultGridView, False)
         ConfigButton.Enabled = True
     End Sub
+    ''' <summary>
+    ''' The setting stored under the given name, read from the program's settings key; no piece
+    ''' held it.
+    ''' </summary>
+    Private Function vr(ByVal name As String) As Object
+        Return DataAccess.SettingsKey.GetValue(name, String.Empty)
+    End Function
+
     ''' <summary>
     ''' As an Async Sub, any failed request raises its exception on the UI thread rather than
     ''' returning it to the caller.
@@ -90,13 +98,13 @@ Partial Public NotInheritable Class ProductSyncForm
             SortCheck.Font = New Font(SortCheck.Font.Name, SortCheck.Font.Size, FontStyle.Strikeout)
             GroupCheck.Font = New Font(GroupCheck.Font.Name, GroupCheck.Font.Size, FontStyle.Strikeout)
             EnableCheck.Font = New Font(EnableCheck.Font.Name, EnableCheck.Font.Size, FontStyle.Strikeout)
-            TextEdit41.Font = New Font(TextEdit41.Font.Name, TextEdit41.Font.Size, FontStyle.Strikeout)
+            ReadOnlyCheck.Font = New Font(ReadOnlyCheck.Font.Name, ReadOnlyCheck.Font.Size, FontStyle.Strikeout)
             ExpandCheck.Font = New Font(ExpandCheck.Font.Name, ExpandCheck.Font.Size, FontStyle.Strikeout)
         Else
             SortCheck.Font = New Font(SortCheck.Font.Name, SortCheck.Font.Size)
             GroupCheck.Font = New Font(GroupCheck.Font.Name, GroupCheck.Font.Size)
             EnableCheck.Font = New Font(EnableCheck.Font.Name, EnableCheck.Font.Size)
-            TextEdit41.Font = New Font(TextEdit41.Font.Name, TextEdit41.Font.Size)
+            ReadOnlyCheck.Font = New Font(ReadOnlyCheck.Font.Name, ReadOnlyCheck.Font.Size)
             ExpandCheck.Font = New Font(ExpandCheck.Font.Name, ExpandCheck.Font.Size)
         End If
     End Sub

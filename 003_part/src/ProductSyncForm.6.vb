@@ -6,6 +6,9 @@ Imports WooCommerceNET.WooCommerce
 Partial Public NotInheritable Class ProductSyncForm
     Inherits XtraForm
 
+    ' The items the last run synchronised, cleared when a run starts; no piece declared it.
+    Private _syncedItems As New List(Of String)
+
     ''' <summary>
     ''' Runs the whole sync in a fixed order: guard checks, the optional visibility pass,
     ''' categories, product deletion, product upload, then cross-sells. Each step reads ids written
@@ -22,7 +25,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
             ' At least one of these three options is required. DeleteProductsCheck alone does not
             ' pass this check.
-            If EnableCheck.Checked = False And ProductsCheck.Checked = False And ExpandCheck.Checked = False Then
+            If EnableCheck.Checked = False And ReadOnlyCheck.Checked = False And ExpandCheck.Checked = False Then
                 Dim msg As String = "No synchronization type choosen"
                 XtraMessageBox.Show(msg, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -326,7 +329,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
             Dim ImageView As DataView
 
-            If ProductsCheck.Checked Then
+            If ReadOnlyCheck.Checked Then
 
                 i = 0
                 WooCommerceSync.LoadMetaKeys(DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142940892)))

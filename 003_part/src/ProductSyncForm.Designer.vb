@@ -828,6 +828,12 @@ Partial Public NotInheritable Class ProductSyncForm
         Me.FilterGroup.ResumeLayout(False)
         CType(Me.OptionsGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.OptionsGroup.ResumeLayout(False)
+        ' The controls the other pieces' code uses that no piece creates, in one scrolling panel.
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel() With {.Dock = System.Windows.Forms.DockStyle.Bottom, .Height = 120, .AutoScroll = True}
+        Me.ToggleSwitch10 = New DevExpress.XtraEditors.ToggleSwitch()
+        Me.DeleteProductsCheck = New DevExpress.XtraEditors.CheckEdit()
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.ToggleSwitch10, Me.DeleteProductsCheck})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
 
     End Sub

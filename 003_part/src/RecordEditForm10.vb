@@ -198,7 +198,7 @@ Public Class RecordEditForm10
     Catch
     Finally
       btnSave.Enabled = True
-      If ServiceRegistry.GetSlot48() IsNot Nothing Then ServiceRegistry.GetSlot48().abeq()
+      If ServiceRegistry.GetSlot48() IsNot Nothing Then ServiceRegistry.GetSlot48().CargarDatos()
       ' In add mode avainarvo still holds the constructor value, 0 by default, so that value is
       ' the one looked up.
       GridHelper.FocusRowByValue(gridn, CStr(avainarvo), perusavain)  'Valitse sama rivi uudelleen

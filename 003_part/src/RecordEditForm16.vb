@@ -134,7 +134,7 @@ Public NotInheritable Class RecordEditForm16
 
                     ' The refresh runs after Commit so the new row is visible.
                     If ServiceRegistry.GetSlot48() IsNot Nothing Then
-                        ServiceRegistry.GetSlot48().MaillarıGetir()
+                        ServiceRegistry.GetSlot48().CargarDatos()
                     End If
 
 

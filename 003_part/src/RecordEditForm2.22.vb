@@ -367,8 +367,8 @@ Partial Public Class RecordEditForm2
     Private Sub LoadDefaults(sender As Object, e As ItemClickEventArgs)
         Try
             FormLauncher.ShowWaitForm(Me)
-            ServiceRegistry.GetSlot11().GetGroupLookUp().EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142079879))
-            ServiceRegistry.GetSlot11().GetSourceLookUp().EditValue = SearchLookUp.EditValue
+            ServiceRegistry.GetSlot11().CategoryLookup.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142079879))
+            ServiceRegistry.GetSlot11().ProductLookup.EditValue = SearchLookUp.EditValue
         Catch
 
         End Try

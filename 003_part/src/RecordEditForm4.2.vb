@@ -61,7 +61,7 @@ Partial Public NotInheritable Class RecordEditForm4
             Else
                 AddButtonItem.Caption = TranslationModule.Translate("kaydet")
                 TopBar.Visible = True
-                mSecimKayitId = SqlClauseBuilder.BuildColumnSelection(_lookupText, mTablo.Fields, True)
+                mSecimKayitId = SqlClauseBuilder.BuildArrayValueList(_lookupText, mTablo.Fields, True)
                 ShowPage(mKayitId)
             End If
         Catch ex As Exception
@@ -79,8 +79,8 @@ Partial Public NotInheritable Class RecordEditForm4
     ''' </summary>
     Private Sub FillTags()
         Try
-            CType(cmbGelirGiderTuru, Control).Tag = CallerVerifier.GetString2(-1143574474) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144735673), "gelirGiderTuru", False) & ";TABLO_ALAN" & ";|" & "" & ";goster`lkpGelirGider" & ";goster``n_Sahalar_id" & ";goster:=YOK" & ";goster:.+YOK"
-            GridHelper.BindLookUpFromFile(cmbGelirGiderTuru, CStr(CType(cmbGelirGiderTuru, Control).Tag), CallerVerifier.GetString2(-1144101327), "Gelir; gider türü", CallerVerifier.GetString2(-1144246835), False, 12)
+            CType(SortLookUp, Control).Tag = CallerVerifier.GetString2(-1143574474) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144735673), "gelirGiderTuru", False) & ";TABLO_ALAN" & ";|" & "" & ";goster`lkpGelirGider" & ";goster``n_Sahalar_id" & ";goster:=YOK" & ";goster:.+YOK"
+            GridHelper.BindLookUpFromFile(SortLookUp, CStr(CType(SortLookUp, Control).Tag), CallerVerifier.GetString2(-1144101327), "Gelir; gider türü", CallerVerifier.GetString2(-1144246835), False, 12)
             CType(CategoryLookUp, Control).Tag = CallerVerifier.GetString2(-1143376457) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144285098), "hesapTuru", False) & ";TABLO_ALAN" & ";&char" & ";lk`ve_vergihesaplari" & ";goster``hesapTuru" & ";goster:=KDV:ÖTV" & ";goster:.+KDV:ÖTV"
             GridHelper.BindLookUpFromFile(CategoryLookUp, CStr(CType(CategoryLookUp, Control).Tag), CallerVerifier.GetString2(-1144124964), "Hesap türü", CallerVerifier.GetString2(-1143376261), False, 12)
             CType(ThirdLookUp, Control).Tag = CallerVerifier.GetString2(-1144284746) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144284923), "dovizTuru", False) & ";TABLO_ALAN" & ";%varchar(250)" & ";lk`ve_options" & ";goster``options" & ";goster:=DOVIZ" & ";goster:.+DOVIZ"
@@ -134,20 +134,20 @@ Partial Public NotInheritable Class RecordEditForm4
                 ToDateEdit.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287695)), 2, MidpointRounding.AwayFromZero)
                 ' The total is always the sum of the two rounded parts. FilterValueEdit below is
                 ' its percentage at the rate in PathEdit. For example, 1250.00 at 18 gives 225.00.
-                TotalEdit.EditValue = FilterNameEdit.EditValue + ToDateEdit.EditValue
-                ValueEdit1.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287312)), 2, MidpointRounding.AwayFromZero)
-                ValueEdit2.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287365)), 2, MidpointRounding.AwayFromZero)
-                FilterValueEdit.EditValue = Math.Round(TotalEdit.EditValue * PathEdit.EditValue / 100, 2, MidpointRounding.AwayFromZero)
+                EndEdit.EditValue = FilterNameEdit.EditValue + ToDateEdit.EditValue
+                StartEdit.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287312)), 2, MidpointRounding.AwayFromZero)
+                FromDateEdit.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287365)), 2, MidpointRounding.AwayFromZero)
+                FilterValueEdit.EditValue = Math.Round(EndEdit.EditValue * PathEdit.EditValue / 100, 2, MidpointRounding.AwayFromZero)
             End If
         Catch ex As Exception
             ' Any failure while reading or rounding zeroes all summary fields together, so none is
             ' left showing a stale partial result.
             FilterNameEdit.EditValue = 0
-            ValueEdit1.EditValue = 0
-            ValueEdit2.EditValue = 0
+            StartEdit.EditValue = 0
+            FromDateEdit.EditValue = 0
             MinAmountEdit.EditValue = 0
             ToDateEdit.EditValue = 0
-            TotalEdit.EditValue = 0
+            EndEdit.EditValue = 0
             FilterValueEdit.EditValue = 0
         End Try
     End Sub
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Try
             ' sayfa kayıt öncesi kontrol ve doğrulamalar. false dönerse kayıt iptal edilir
             If IsDate(DueDateEdit.EditValue) = False Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144284164)), TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Information) : Return False
-            If GridHelper.ValidateLookUpEdit(cmbGelirGiderTuru, String.Empty, False, False) = False Then XtraMessageBox.Show(TranslationModule.Translate("Gelir Gider Türü seçili değil !"), TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Return False
+            If GridHelper.ValidateLookUpEdit(SortLookUp, String.Empty, False, False) = False Then XtraMessageBox.Show(TranslationModule.Translate("Gelir Gider Türü seçili değil !"), TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Return False
             If GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False) = False Then XtraMessageBox.Show(TranslationModule.Translate("Hesap türü seçili değil !"), TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Return False
             If GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) = False Then XtraMessageBox.Show(TranslationModule.Translate("Doviz türü seçili değil !"), TranslationModule.Translate("Uygulama uyarısı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Return False
             ' A zero amount is rejected.
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class RecordEditForm4
                 End If
             Else
                 ' The insert uses mKayitId, and the grid focuses on that same id after rebinding.
-                mControlString = CStr(DataAccess2.BuildInsertSql(Me, _lookupText, mSecim, mTablo, mFormControlleri, mKayitId, Nothing, Nothing, String.Empty, False, String.Empty))
+                mControlString = CStr(DataAccess2.BuildUpdateSql(Me, _lookupText, mSecim, mTablo, mFormControlleri, mKayitId, Nothing, Nothing, String.Empty, False, String.Empty))
                 DataAccess2.ExecuteNonQueryTransacted(mControlString)
                 If _filterColumn.Length > 0 Then
                     DataAccess2.BindGridFromCode(mDataGrid, _filterColumn)
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class RecordEditForm4
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, sartlar, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                     ' Runs only after the scripts report success. CInt throws on an empty
                     ' selection, and the surrounding catch swallows it.
-                    PostingService.MarkPosted(CInt(cmbGelirGiderTuru.EditValue))
+                    PostingService.MarkPosted(CInt(SortLookUp.EditValue))
 
                     ' Each open list is refreshed only if its slot is registered. A missing slot
                     ' is skipped.
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class RecordEditForm4
             ' midpoints away from zero. For example, 1000 at 18 gives 180.00. Text that is empty
             ' or not numeric throws, and the catch leaves both fields unchanged.
             CodeEdit.Text = CStr(Math.Round(Decimal.Divide(Decimal.Multiply(Convert.ToDecimal(NotesEdit.Text), Convert.ToDecimal(PathEdit.Text)), 100), 2, MidpointRounding.AwayFromZero))
-            FilterValueEdit.Text = CStr(Math.Round(Decimal.Divide(Decimal.Multiply(Convert.ToDecimal(TotalEdit.Text), Convert.ToDecimal(PathEdit.Text)), 100), 2, MidpointRounding.AwayFromZero))
+            FilterValueEdit.Text = CStr(Math.Round(Decimal.Divide(Decimal.Multiply(Convert.ToDecimal(EndEdit.Text), Convert.ToDecimal(PathEdit.Text)), 100), 2, MidpointRounding.AwayFromZero))
         Catch
         End Try
     End Sub

@@ -7,11 +7,11 @@ Partial Public NotInheritable Class RecordEditForm4
     Private Sub CopyEditValues(ByVal sender As Object, ByVal e As EventArgs)
         Try
             NameEdit.EditValue = FilterNameEdit.EditValue
-            NotesEdit.EditValue = GetNotesSourceEdit().EditValue
+            NotesEdit.EditValue = EndEdit.EditValue
             AmountEdit.EditValue = ToDateEdit.EditValue
             CodeEdit.EditValue = FilterValueEdit.EditValue
-            ReferenceEdit.EditValue = GetReferenceSourceEdit().EditValue
-            GetExtraEdit().EditValue = GetExtraSourceEdit().EditValue
+            ReferenceEdit.EditValue = StartEdit.EditValue
+            DescriptionEdit.EditValue = FromDateEdit.EditValue
             QuantityEdit.EditValue = MinAmountEdit.EditValue
             ' Save runs only after every copy above, so the saved record already holds the copied
             ' values. If any copy throws, nothing is saved.
@@ -35,10 +35,10 @@ Partial Public NotInheritable Class RecordEditForm4
         Try
             ' While this flag is set, the sequence field keeps its current value.
             If _suppressIncrement Then Exit Sub
-            If GridHelper.ValidateLookUpEdit(GetParentIdEdit(), String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(SortLookUp, String.Empty, False, False) Then
                 ' The next number is one above the value the query returns for the selected
                 ' parent, so 41 gives 42. The query times out after 30 seconds.
-                Dim int As Long = DataAccess.QueryLongOnConnection(CStr(CallerVerifier.GetString2(-1144495201) & GetParentIdEdit().EditValue), DataAccess.Connection, 30)
+                Dim int As Long = DataAccess.QueryLongOnConnection(CStr(CallerVerifier.GetString2(-1144495201) & SortLookUp.EditValue), DataAccess.Connection, 30)
                 ExportPathEdit.EditValue = int + 1
             Else
                 ' Without a valid parent the sequence falls back to 0.

@@ -23,6 +23,24 @@ Public NotInheritable Class RecordEditorForm11
     Private cw As New List(Of String)
     Dim Newtemp As New List(Of String)
     Private LookUpRepository As New RepositoryItemLookUpEdit
+    ' The find value that means no row is focused on open: the constructor's default for s3.
+    Private Const XtraFindmodeOff As String = "-1"
+    ' The messages, table, column and setting names this window uses; their text is not in the
+    ' source, so each holds its name.
+    Private Const msgSave As String = "msgSave"
+    Private Const msgSaveChanges As String = "msgSaveChanges"
+    Private Const msgDelete As String = "msgDelete"
+    Private Const msgDeleteRecord As String = "msgDeleteRecord"
+    Private Const msgRecordNotLoad As String = "msgRecordNotLoad"
+    Private Const msgWarning As String = "msgWarning"
+    Private Const msgGender As String = "msgGender"
+    Private Const usersIdentity As String = "usersIdentity"
+    Private Const table_Customers As String = "table_Customers"
+    Private Const colDeleted As String = "colDeleted"
+    Private Const balance_id_name As String = "balance_id_name"
+    Private Const PrintingSrv As String = "PrintingSrv"
+    Private Const iniConsumerKey As String = "iniConsumerKey"
+    Private Const iniConsumerSecret As String = "iniConsumerSecret"
 
     ''' <summary>
     ''' s1 is the key column used for sorting, deleting and focusing rows. s3 is the value of the

@@ -1169,6 +1169,14 @@ Partial Public NotInheritable Class RecordEditorForm15
         CType(Me.OwnerLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ParentLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GroupLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The controls the other pieces' code uses that no piece creates, in one scrolling panel.
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel() With {.Dock = System.Windows.Forms.DockStyle.Bottom, .Height = 120, .AutoScroll = True}
+        Me.dttLavorazione = New DevExpress.XtraEditors.DateEdit()
+        Me.cmbTipologiaLavorazione = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LinkedLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DateEdit = New DevExpress.XtraEditors.DateEdit()
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.dttLavorazione, Me.cmbTipologiaLavorazione, Me.LinkedLookUp, Me.DateEdit})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

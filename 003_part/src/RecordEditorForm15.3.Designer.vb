@@ -70,4 +70,8 @@ Partial Class RecordEditorForm15
     Friend WithEvents RegionGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dttLavorazione As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbTipologiaLavorazione As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LinkedLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DateEdit As DevExpress.XtraEditors.DateEdit
 End Class

@@ -106,7 +106,7 @@ Partial Public NotInheritable Class RecordEditorForm15
                     End If
 
                     If Not ServiceRegistry.GetSlot85() Is Nothing Then
-                        ServiceRegistry.GetSlot85().ToolBarRicercaDaProduzione_ButtonClick(Nothing, Nothing)
+                        ServiceRegistry.GetSlot85().OnRefreshClick(Nothing, Nothing)
 
                     End If
                     If unp Then Me.Close()

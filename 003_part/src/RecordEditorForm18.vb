@@ -496,7 +496,7 @@ Public NotInheritable Class RecordEditorForm18
                 End If
 
                 ' Called only after a successful save.
-                If ServiceRegistry.GetSlot41() IsNot Nothing Then ServiceRegistry.GetSlot41().anxj(Nothing, Nothing)
+                If ServiceRegistry.GetSlot41() IsNot Nothing Then ServiceRegistry.GetSlot41().ReloadKeepFocus(Nothing, Nothing)
 
             End If
         Catch ex As Exception

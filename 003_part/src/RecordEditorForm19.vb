@@ -282,7 +282,7 @@ Public NotInheritable Class RecordEditorForm19
                     refresh_grid_data()
                 End If
 
-                ServiceRegistry.GetSlot08().cdip()
+                ServiceRegistry.GetSlot08().MarkRefreshPending()
             End If
 
         Catch ex As Exception

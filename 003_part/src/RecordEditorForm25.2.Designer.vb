@@ -56,4 +56,9 @@ Partial NotInheritable Class RecordEditorForm25
     Friend WithEvents CopyMenuItem As ToolStripMenuItem
     Friend WithEvents MenuSeparator As ToolStripSeparator
     Friend WithEvents ExtraMenuItem As ToolStripMenuItem
+    Friend WithEvents RowCountItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents FocusedRowItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RecordInfoPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Phone2Editor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CountryEditor As DevExpress.XtraEditors.TextEdit
 End Class

@@ -34,6 +34,18 @@ Partial Public NotInheritable Class RecordEditorForm25
     Friend WithEvents InfoButton As BarButtonItem
     Friend WithEvents GetGridSplit As DevExpress.XtraGrid.GridSplitContainer
 
+    ' State that the load and close code keeps and no piece declared.
+    Private _closeWithoutPrompt As Boolean
+    Private _recordNotFound As Boolean
+    Private _openedFromParent As Boolean
+    Private _gridRows As New List(Of String)
+    Private _detailKeyFields As New List(Of String)
+    Private _detailOriginalValues As List(Of String)
+    Private _detailCurrentValues As List(Of String)
+    Private _currentValues As List(Of String)
+    Private _selectSql As String
+    Private _pageKeys As New List(Of String)
+
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Bounds are stored on every close, including the early closes from OnFormLoad. Errors
@@ -81,8 +93,8 @@ Partial Public NotInheritable Class RecordEditorForm25
             ' data source is replaced rather than merged.
             _parentTable = CallerVerifier.GetString2(-1142122144) & detailTableName
             _groupField = CallerVerifier.GetString2(-1142122227) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262)
-            _detailSql = DataAccess.JoinNonEmpty(_parentTable, _groupField, String.Empty)
-            GridHost.DataSource = DataAccess2.FillDataTable(_detailSql, CallerVerifier.GetString2(-1144099859))
+            _orderField = DataAccess.JoinNonEmpty(_parentTable, _groupField, String.Empty)
+            GridHost.DataSource = DataAccess2.FillDataTable(_orderField, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
         End Try
     End Sub
@@ -93,23 +105,23 @@ Partial Public NotInheritable Class RecordEditorForm25
             ' Otherwise a query without it is used.
             If GridHelper.ValidateLookUpEdit(CategoryLookup, String.Empty, False, False) Then
                 Dim row As DataRowView = CType(CategoryLookup.Properties.GetDataSourceRowByKeyValue(CategoryLookup.EditValue), DataRowView)
-                _categoryRepositoryEditor.Tag = CallerVerifier.GetString2(-1142122223) & row(CallerVerifier.GetString2(-1144872347)) & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
+                _lookUpRepository.Tag = CallerVerifier.GetString2(-1142122223) & row(CallerVerifier.GetString2(-1144872347)) & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
             Else
-                _categoryRepositoryEditor.Tag = CallerVerifier.GetString2(-1142121953) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
+                _lookUpRepository.Tag = CallerVerifier.GetString2(-1142121953) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144439452), String.Empty, False) & CallerVerifier.GetString2(-1142121892)
             End If
-            GridHelper.BindRepositoryLookUpFromFile(_categoryRepositoryEditor, CStr(_categoryRepositoryEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 14)
-            GridHost.RepositoryItems.Add(_categoryRepositoryEditor)
-            ItemsView.Columns(CallerVerifier.GetString2(-1144824569)).ColumnEdit = _categoryRepositoryEditor
+            GridHelper.BindRepositoryLookUpFromFile(_lookUpRepository, CStr(_lookUpRepository.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144835434), String.Empty, False, 14)
+            GridHost.RepositoryItems.Add(_lookUpRepository)
+            ItemsView.Columns(CallerVerifier.GetString2(-1144824569)).ColumnEdit = _lookUpRepository
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub AddStatusColumnEditor()
         Try
-            _unitRepositoryEditor.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
-            GridHelper.BindRepositoryLookUpFromFile(_unitRepositoryEditor, CStr(_unitRepositoryEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 14)
-            GridHost.RepositoryItems.Add(_unitRepositoryEditor)
-            ItemsView.Columns(CallerVerifier.GetString2(-1144223682)).ColumnEdit = _unitRepositoryEditor
+            _lookUpRepository2.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindRepositoryLookUpFromFile(_lookUpRepository2, CStr(_lookUpRepository2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 14)
+            GridHost.RepositoryItems.Add(_lookUpRepository2)
+            ItemsView.Columns(CallerVerifier.GetString2(-1144223682)).ColumnEdit = _lookUpRepository2
             ConfigureLookupEditor(False)
         Catch ex As Exception
         End Try
@@ -119,17 +131,17 @@ Partial Public NotInheritable Class RecordEditorForm25
         Try
             ' The editor is rebound only when it has no data source yet or when a reload is
             ' forced. The auto-filter row setting below is applied on every call.
-            If Not GridHelper.HasSearchLookUpDataSource(_searchRepositoryEditor) Or forceReload Then
-                _searchRepositoryEditor.Tag = CallerVerifier.GetString2(-1142121618) & DataAccess.FalseText & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144223881), CallerVerifier.GetString2(-1144745948), False) & CallerVerifier.GetString2(-1144835385)
-                GridHelper.BindSearchLookUpFromQuery(_searchRepositoryEditor, _searchRepositoryEditor.View, CStr(_searchRepositoryEditor.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102885), String.Empty, True)
-                GridHost.RepositoryItems.Add(_searchRepositoryEditor)
-                ItemsView.Columns(CallerVerifier.GetString2(-1144454629)).ColumnEdit = _searchRepositoryEditor
+            If Not GridHelper.HasSearchLookUpDataSource(_searchLookUpRepository) Or forceReload Then
+                _searchLookUpRepository.Tag = CallerVerifier.GetString2(-1142121618) & DataAccess.FalseText & CallerVerifier.GetString2(-1144219520) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144223881), CallerVerifier.GetString2(-1144745948), False) & CallerVerifier.GetString2(-1144835385)
+                GridHelper.BindSearchLookUpFromQuery(_searchLookUpRepository, _searchLookUpRepository.View, CStr(_searchLookUpRepository.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144102885), String.Empty, True)
+                GridHost.RepositoryItems.Add(_searchLookUpRepository)
+                ItemsView.Columns(CallerVerifier.GetString2(-1144454629)).ColumnEdit = _searchLookUpRepository
                 ' Header and row font sizes come from settings and fall back to the given default
                 ' when the setting is absent.
-                _searchRepositoryEditor.View.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397))))
-                _searchRepositoryEditor.View.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517827), CallerVerifier.GetString2(-1144033397))))
+                _searchLookUpRepository.View.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397))))
+                _searchLookUpRepository.View.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), CSng(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517827), CallerVerifier.GetString2(-1144033397))))
             End If
-            _searchRepositoryEditor.View.OptionsView.ShowAutoFilterRow = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False))
+            _searchLookUpRepository.View.OptionsView.ShowAutoFilterRow = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False))
         Catch ex As Exception
         End Try
     End Sub
@@ -150,9 +162,9 @@ Partial Public NotInheritable Class RecordEditorForm25
             ItemsView.Columns(CallerVerifier.GetString2(-1144123118)).Width = 80
             GridHelper.FormatNumericColumnDecimals(ItemsView, CallerVerifier.GetString2(-1144010669), FormLauncher.ColorSchemeIndex)
             ' Amounts are edited with 2 decimal places.
-            _amountRepositoryEditor = GridHelper.CreatePrecisionTextEdit(FormLauncher.ColorSchemeIndex, 2)
-            GridHost.RepositoryItems.Add(_amountRepositoryEditor)
-            ItemsView.Columns(CallerVerifier.GetString2(-1144010669)).ColumnEdit = _amountRepositoryEditor
+            _textEditRepository = GridHelper.CreatePrecisionTextEdit(FormLauncher.ColorSchemeIndex, 2)
+            GridHost.RepositoryItems.Add(_textEditRepository)
+            ItemsView.Columns(CallerVerifier.GetString2(-1144010669)).ColumnEdit = _textEditRepository
         Catch ex As Exception
         End Try
     End Sub
@@ -178,7 +190,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 End If
             End If
             Me.Cursor = Cursors.WaitCursor
-            _currentRecord = DataAccess2.GetTableSchema(_mainTableName)
+            _currentRecord = DataAccess2.GetTableSchema(_tableName)
             If _currentRecord.Columns Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' This flag makes FormClosing close without prompting, because no record could be
@@ -187,23 +199,23 @@ Partial Public NotInheritable Class RecordEditorForm25
                 MyBase.Close()
             End If
             _keyField = CallerVerifier.GetString2(-1144101327)
-            _formControls = GridHelper.CollectFormControls(Me, _currentRecord)
+            _editControls = GridHelper.CollectFormControls(Me, _currentRecord)
             ServiceRegistry.SetSlot11(Me)
-            _detailSchema = DataAccess2.GetTableSchema(detailTableName)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144824569), CallerVerifier.GetString2(-1144835434), _detailSchema)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010669), CallerVerifier.GetString2(-1144026164), _detailSchema)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144223682), CallerVerifier.GetString2(-1144223720), _detailSchema)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144835394), CallerVerifier.GetString2(-1144835511), _detailSchema)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144835453), CallerVerifier.GetString2(-1144835542), _detailSchema)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144454629), CallerVerifier.GetString2(-1144835581), _detailSchema)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123118), CallerVerifier.GetString2(-1144211503), _detailSchema)
+            _detailColumns = DataAccess2.GetTableSchema(detailTableName)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144824569), CallerVerifier.GetString2(-1144835434), _detailColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010669), CallerVerifier.GetString2(-1144026164), _detailColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144223682), CallerVerifier.GetString2(-1144223720), _detailColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144835394), CallerVerifier.GetString2(-1144835511), _detailColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144835453), CallerVerifier.GetString2(-1144835542), _detailColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144454629), CallerVerifier.GetString2(-1144835581), _detailColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123118), CallerVerifier.GetString2(-1144211503), _detailColumns)
             _detailKeyFields.Clear()
             _detailKeyFields.Add(CallerVerifier.GetString2(-1142120713))
             ItemsView.OptionsView.ColumnAutoWidth = True
             ' The original and current detail value arrays have one entry per detail schema
-            ' column, so they must be built after _detailSchema is read.
-            _detailOriginalValues = DataAccess.CreateBlankStrings(_detailSchema.Columns.Count)
-            _detailCurrentValues = DataAccess.CreateBlankStrings(_detailSchema.Columns.Count)
+            ' column, so they must be built after _detailColumns is read.
+            _detailOriginalValues = DataAccess.CreateBlankStrings(_detailColumns.Columns.Count)
+            _detailCurrentValues = DataAccess.CreateBlankStrings(_detailColumns.Columns.Count)
             ' If no bounds have been stored, the form opens at 800 x 550.
             FormLauncher.RestoreFormBounds(Me, 800, 550)
             ' When a parent form opened this one, it is placed 30 px down and right of the parent,
@@ -217,12 +229,12 @@ Partial Public NotInheritable Class RecordEditorForm25
             ApplyLookupTags()
             ClearInputs()
             UpdateBarVisibility()
-            ' These three arrays are sized from _formControls, so CollectFormControls has to run
+            ' These three arrays are sized from _editControls, so CollectFormControls has to run
             ' before this point.
-            _originalValues = DataAccess.CreateBlankStrings(_formControls.Count)
-            _currentValues = DataAccess.CreateBlankStrings(_formControls.Count)
-            _keyTypes = DataAccess.CreateBlankStrings(_formControls.Count)
-            _selectSql = SqlClauseBuilder.BuildArrayValueList(_mainTableName, _currentRecord.Columns, True)
+            _originalValues = DataAccess.CreateBlankStrings(_editControls.Count)
+            _currentValues = DataAccess.CreateBlankStrings(_editControls.Count)
+            _keyTypes = DataAccess.CreateBlankStrings(_editControls.Count)
+            _selectSql = SqlClauseBuilder.BuildArrayValueList(_tableName, _currentRecord.Columns, True)
             ' Filter mode loads id 0 (a new, empty record) and then fills the fields. Otherwise
             ' the record given by _recordId is loaded.
             If _applyFilter Then
@@ -259,9 +271,9 @@ Partial Public NotInheritable Class RecordEditorForm25
             If recordId > 0 Then _pageKeys.Add(CStr(recordId)) Else _pageKeys.Add(CallerVerifier.GetString2(-1144246573))
             Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142122455)) & CallerVerifier.GetString2(-1142120807) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262)
             DataAccess2.FillControlsFromReader(_keyTypes, _selectSql, _keyField, CInt(_recordId.ToString()), String.Empty, 10, Nothing)
-            GridHelper.FillControlValues(0, Me, _formControls, _keyTypes)
+            GridHelper.FillControlValues(0, Me, _editControls, _keyTypes)
             RefreshCaption()
-            If _linkedView IsNot Nothing Then UpdateBarCaptions()
+            If _parentGridView IsNot Nothing Then UpdateBarCaptions()
         Catch ex As Exception
         Finally
             ' The finally block resets the dirty flag even if loading fails, so loading a record

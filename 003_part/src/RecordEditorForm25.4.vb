@@ -36,7 +36,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 Return False
             End If
 
-            Dim vCekTipe As Boolean = GridHelper.ValidateSearchLookUpEdit(CategoryLookup, String.Empty, False, False)
+            Dim vCekTipe As Boolean = GridHelper.ValidateLookUpEdit(CategoryLookup, String.Empty, False, False)
             If vCekTipe = False Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144833296)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
                                     MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class RecordEditorForm25
         Try
             QuantityEditor.EditValue = String.Empty
             CodeEditor.EditValue = String.Empty
-            If GridHelper.ValidateSearchLookUpEdit(CategoryLookup, String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(CategoryLookup, String.Empty, False, False) Then
                 ' _currentNumber is kept for the voucher queries, while the other queries read
                 ' CategoryLookup.EditValue directly.
                 _currentNumber = CInt(CategoryLookup.EditValue)

@@ -150,7 +150,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The debt-account form opens only when the category lookup validates, and its
             ' EditValue must convert to Integer.
-            If GridHelper.ValidateSearchLookUpEdit(Me.CategoryLookup(), String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(Me.CategoryLookup(), String.Empty, False, False) Then
                 If Not FormLauncher.ActivateOwnedForm(Me, "DEBT_ACCOUNT") Then
                     Dim po As New RecordEditForm7(False, 0, "Account_Object_Type", CInt(Me.CategoryLookup().EditValue), Nothing, Nothing, String.Empty)
                     Me.AddOwnedForm(po)

@@ -1087,6 +1087,17 @@ Partial Class RecordEditorForm25
         CType(Me.GetGridSplit.Panel2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetGridSplit, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GetGridSplit.ResumeLayout(False)
+        ' The controls the other pieces' code uses that no piece creates, in one scrolling panel.
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel() With {.Dock = System.Windows.Forms.DockStyle.Bottom, .Height = 120, .AutoScroll = True}
+        Me.RowCountItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.FocusedRowItem = New DevExpress.XtraBars.BarStaticItem()
+        Me.RecordInfoPanel = New DevExpress.XtraEditors.PanelControl()
+        Me.Phone2Editor = New DevExpress.XtraEditors.TextEdit()
+        Me.CountryEditor = New DevExpress.XtraEditors.TextEdit()
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.RecordInfoPanel, Me.Phone2Editor, Me.CountryEditor})
+        Me.ToolbarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RowCountItem, Me.FocusedRowItem})
+        Me.MainBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.RowCountItem, Me.FocusedRowItem})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -3,6 +3,21 @@ Imports Microsoft.Win32
 
 Public Class RecordEntryForm
 
+    ' The lookup query, command, caption, filter and setting texts this window uses; their text is
+    ' not in the source, so each holds its name.
+    Private Const FillComboBoxSettings As String = "FillComboBoxSettings"
+    Private Const CompIdStr As String = "CompIdStr"
+    Private Const DisplayMember As String = "DisplayMember"
+    Private Const StoredProcedure As String = "StoredProcedure"
+    Private Const sforNone As String = "sforNone"
+    Private Const ModuleCaptionProgram As String = "ModuleCaptionProgram"
+    Private Const strSolbetorEmail As String = "strSolbetorEmail"
+    Private Const BeautifyTimeFormat As String = "BeautifyTimeFormat"
+    Private Const OpenSavePath As String = "OpenSavePath"
+    Private Const OpenSaveGr As String = "OpenSaveGr"
+    Private Const OpenSavePt As String = "OpenSavePt"
+    Private Const strSuccessSend As String = "strSuccessSend"
+
     ''' <summary>
     ''' This is the ANSI entry point of the Windows multimedia command API. Its return codes are not
     ''' read anywhere in this form.
@@ -240,7 +255,7 @@ Public Class RecordEntryForm
 
             ' The main calendar reloads after either branch, even when the insert failed or was
             ' rolled back, as long as the service slot is registered.
-            If Not IsNothing(ServiceRegistry.GetSlot105()) Then ServiceRegistry.GetSlot105().ReLoad(Nothing, Nothing)
+            If Not IsNothing(ServiceRegistry.GetSlot105()) Then ServiceRegistry.GetSlot105().OnRefreshClicked(Nothing, Nothing)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try

@@ -436,7 +436,7 @@ Public NotInheritable Class RecordForm
                 ' closes without a save prompt.
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, deleteScripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
 
-                    If Not ServiceRegistry.GetSlot18() Is Nothing Then ServiceRegistry.GetSlot18().RefreshButton_ItemClick(Nothing, Nothing)
+                    If Not ServiceRegistry.GetSlot18() Is Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
 
                     Me.skipClosePrompt = True
 
@@ -483,7 +483,7 @@ Public NotInheritable Class RecordForm
 
             If Not ServiceRegistry.GetSlot18() Is Nothing Then
 
-                ServiceRegistry.GetSlot18().RefreshButton_ItemClick(Nothing, Nothing)
+                ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
 
                 ' Navigation counts are refreshed only when the list in slot 18 is open.
                 If Not sourceView Is Nothing Then

@@ -248,7 +248,7 @@ Public NotInheritable Class RecordGridForm18
             If GridHelper.SaveModifiedGridRows(Me, Me.MainGridView, Me.tableName, Me.selectQuery, Me.keyFieldName, Me.columnLayout, Me.columnNames, Me.originalValues, Me.deletedKeys, Nothing, Nothing, False) Then
                 If reloadAfterSave Then
                     ReloadData()
-                    ServiceRegistry.GetSlot55().bpqq()
+                    ServiceRegistry.GetSlot55().ConfigureQuantityRepository()
                 End If
             End If
         Catch

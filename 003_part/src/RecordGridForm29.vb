@@ -315,11 +315,11 @@ Public Class RecordGridForm29
             ' Finally, it happens even after a failed or aborted save.
             If bl_IS_Tabfile = True Then
                 If Not ServiceRegistry.GetSlot45() Is Nothing Then
-                    ServiceRegistry.GetSlot45().GoToDataRecordYears()
+                    ServiceRegistry.GetSlot45().LoadGrid()
                 End If
             Else
                 If Not ServiceRegistry.GetSlot46() Is Nothing Then
-                    ServiceRegistry.GetSlot46().GoToDataRecordYears()
+                    ServiceRegistry.GetSlot46().LoadGrid()
                 End If
             End If
         End Try

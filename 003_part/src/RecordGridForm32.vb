@@ -198,9 +198,9 @@ Public Class RecordGridForm32
             If ServiceRegistry.GetSlot41() IsNot Nothing Then
                 ' The parent's focused row decides whose discounts are shown. A null Id maps to 0
                 ' and a blank title. With no parent registered, ProdpkId keeps its previous value.
-                If ServiceRegistry.GetSlot41().gv.GetRowCellValue(ServiceRegistry.GetSlot41().gv.FocusedRowHandle, ServiceRegistry.GetSlot41().gv.Columns.ColumnByFieldName("Id")) IsNot System.DBNull.Value Then
-                    ProdpkId = CInt(ServiceRegistry.GetSlot41().gv.GetRowCellValue(ServiceRegistry.GetSlot41().gv.FocusedRowHandle, ServiceRegistry.GetSlot41().gv.Columns.ColumnByFieldName("Id")))
-                    Me.Text = TranslationModule.Translate("Diskon Untuk ") & ServiceRegistry.GetSlot41().gv.GetRowCellValue(ServiceRegistry.GetSlot41().gv.FocusedRowHandle, ServiceRegistry.GetSlot41().gv.Columns("ProductCode"))
+                If ServiceRegistry.GetSlot41().MainView.GetRowCellValue(ServiceRegistry.GetSlot41().MainView.FocusedRowHandle, ServiceRegistry.GetSlot41().MainView.Columns.ColumnByFieldName("Id")) IsNot System.DBNull.Value Then
+                    ProdpkId = CInt(ServiceRegistry.GetSlot41().MainView.GetRowCellValue(ServiceRegistry.GetSlot41().MainView.FocusedRowHandle, ServiceRegistry.GetSlot41().MainView.Columns.ColumnByFieldName("Id")))
+                    Me.Text = TranslationModule.Translate("Diskon Untuk ") & ServiceRegistry.GetSlot41().MainView.GetRowCellValue(ServiceRegistry.GetSlot41().MainView.FocusedRowHandle, ServiceRegistry.GetSlot41().MainView.Columns("ProductCode"))
                 Else
                     ProdpkId = 0
                     Me.Text = String.Empty
@@ -330,7 +330,7 @@ Public Class RecordGridForm32
 
                         End If
                         If ServiceRegistry.GetSlot41() IsNot Nothing Then
-                            ServiceRegistry.GetSlot41().ReloadItem_ItemClick(Nothing, Nothing)
+                            ServiceRegistry.GetSlot41().ReloadKeepFocus(Nothing, Nothing)
 
                         End If
                     End If

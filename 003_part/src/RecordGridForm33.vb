@@ -313,7 +313,7 @@ Public NotInheritable Class RecordGridForm33
                 batch_command.Add(CallerVerifier.GetString2(-1142510299) & recordId.ToString & CallerVerifier.GetString2(-1144100262))
                 batch_command.Add(CallerVerifier.GetString2(-1144253486) & recordId.ToString & CallerVerifier.GetString2(-1144100262))
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, batch_command, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If ServiceRegistry.GetSlot16() IsNot Nothing Then ServiceRegistry.GetSlot16().syo(Nothing, Nothing)
+                    If ServiceRegistry.GetSlot16() IsNot Nothing Then ServiceRegistry.GetSlot16().RefreshGridFilters(Nothing, Nothing)
                     skipClosingPrompt = True
                     isModified = False
                     Close()

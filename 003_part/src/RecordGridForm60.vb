@@ -22,6 +22,9 @@ Public Class RecordGridForm60
     Private _deletedKeys As New List(Of String)
     Public _selectedId, _editMode, _dayOffset As Integer
     Public _expectedRowCount As Integer = 0
+    ' The store and user RowEditorForm2 reads from this window for its transfer query; no piece sets them.
+    Public StoreId As Integer
+    Public UserId As Integer
     Private _lookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Private _addOnlyMode As Boolean
 
@@ -159,8 +162,8 @@ Public Class RecordGridForm60
     Public Sub LoadSelectedId()
         Try
             If Not ServiceRegistry.GetSlot09() Is Nothing Then
-                If Not ServiceRegistry.GetSlot09().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot09().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot09().MainGridView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
-                    _selectedId = CInt(ServiceRegistry.GetSlot09().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot09().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot09().MainGridView.Columns(CallerVerifier.GetString2(-1144101327))))
+                If Not ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, ServiceRegistry.GetSlot09()._gridView2.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+                    _selectedId = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, ServiceRegistry.GetSlot09()._gridView2.Columns(CallerVerifier.GetString2(-1144101327))))
                 Else
                     _selectedId = 0
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142515040)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)

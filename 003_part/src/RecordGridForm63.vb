@@ -238,7 +238,7 @@ Public NotInheritable Class RecordGridForm63
         End If
     End Sub
     ''' <summary>
-    ''' The grid is reloaded only when b_NeedUpdate is set and the save succeeds. GetSlot08().cdip()
+    ''' The grid is reloaded only when b_NeedUpdate is set and the save succeeds. GetSlot08().MarkRefreshPending()
     ''' is also called only on success.
     ''' </summary>
     Private Sub SaveChanges(ByVal b_NeedUpdate As Boolean)
@@ -247,7 +247,7 @@ Public NotInheritable Class RecordGridForm63
                 If b_NeedUpdate Then
                     Call LoadData()
                 End If
-                ServiceRegistry.GetSlot08().cdip()
+                ServiceRegistry.GetSlot08().MarkRefreshPending()
             End If
         Catch
         End Try

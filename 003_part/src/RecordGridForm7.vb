@@ -30,6 +30,9 @@ Public NotInheritable Class RecordGridForm7
     ''' With the default of 0, closing is refused as soon as the grid has any row.
     ''' </summary>
     Public TargetCount As Integer = 0
+    ' The store and user RowEditorForm2 reads from this window for its transfer query; no piece sets them.
+    Public StoreId As Integer
+    Public UserId As Integer
     Private IsGroupMode As Boolean
 
 

@@ -128,8 +128,8 @@ Public Class RecordListForm19
             If ServiceRegistry.GetSlot58() IsNot Nothing Then
                 ' The parent id is read from the parent grid's focused row, and DBNull gives 0.
                 ' Without a parent form, ParentId keeps whatever value a caller set.
-                If ServiceRegistry.GetSlot58().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot58().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot58().MainGridView.Columns(CallerVerifier.GetString2(-1144429920))) IsNot DBNull.Value Then
-                    ParentId = CInt(ServiceRegistry.GetSlot58().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot58().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot58().MainGridView.Columns(CallerVerifier.GetString2(-1144429920))))
+                If ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144429920))) IsNot DBNull.Value Then
+                    ParentId = CInt(ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144429920))))
                 Else
                     ParentId = 0
                 End If
@@ -328,8 +328,8 @@ Public Class RecordListForm19
                 ' created. Both text columns take the same parent column from the parent grid's
                 ' focused row. With no parent form registered, nothing is copied.
                 If MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then
-                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot58().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot58().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot58().MainGridView.Columns(CallerVerifier.GetString2(-1144249907))))
-                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1143185990)), ServiceRegistry.GetSlot58().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot58().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot58().MainGridView.Columns(CallerVerifier.GetString2(-1144249907))))
+                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144249907))))
+                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1143185990)), ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144249907))))
                 End If
             End If
         Catch

@@ -89,8 +89,8 @@ Public NotInheritable Class RecordListForm7
         Try
             If ServiceRegistry.GetSlot28() IsNot Nothing Then
                 ' A DBNull cell is mapped to 0 rather than assigned to the Integer field.
-                If ServiceRegistry.GetSlot28.mVista.GetRowCellValue(ServiceRegistry.GetSlot28.mVista.FocusedRowHandle, ServiceRegistry.GetSlot28.mVista.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot System.DBNull.Value Then
-                    FocusedRowId = ServiceRegistry.GetSlot28.mVista.GetRowCellValue(ServiceRegistry.GetSlot28.mVista.FocusedRowHandle, ServiceRegistry.GetSlot28.mVista.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327)))
+                If ServiceRegistry.GetSlot28.GetPagesView.GetRowCellValue(ServiceRegistry.GetSlot28.GetPagesView.FocusedRowHandle, ServiceRegistry.GetSlot28.GetPagesView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot System.DBNull.Value Then
+                    FocusedRowId = ServiceRegistry.GetSlot28.GetPagesView.GetRowCellValue(ServiceRegistry.GetSlot28.GetPagesView.FocusedRowHandle, ServiceRegistry.GetSlot28.GetPagesView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327)))
                 Else
                     FocusedRowId = 0
                 End If

@@ -380,13 +380,13 @@ Public NotInheritable Class RecordsForm2
                 If ServiceRegistry.GetSlot42() IsNot Nothing Then
                     If e.Column.Name = CallerVerifier.GetString2(-1144682236) Then
                         Dim i As Integer
-                        Dim vistaDettaglio As GridView = ServiceRegistry.GetSlot42().GetGridView()
+                        Dim vistaDettaglio As GridView = ServiceRegistry.GetSlot42().GridView
                         For i = 0 To vistaDettaglio.DataRowCount - 1
                             vistaDettaglio.SetRowCellValue(i, CallerVerifier.GetString2(-1144682745), MainView.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144682745)))
                         Next
                     End If
-                    ServiceRegistry.GetSlot42().GetGridView().CloseEditor()
-                    If ServiceRegistry.GetSlot42().GetGridView().UpdateCurrentRow() Then
+                    ServiceRegistry.GetSlot42().GridView.CloseEditor()
+                    If ServiceRegistry.GetSlot42().GridView.UpdateCurrentRow() Then
                         ServiceRegistry.GetSlot42().SaveChanges(True, False)
                     End If
                 End If

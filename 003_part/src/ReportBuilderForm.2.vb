@@ -204,7 +204,7 @@ Partial Public NotInheritable Class ReportBuilderForm
     End Function
 
     Private Function IsOtherListUnchanged() As Boolean
-        If OtherGroupSelector.Properties.Items.Count = Me._baselineCount Then
+        If AltGroupSelector.Properties.Items.Count = Me._baselineCount Then
             Return True
         Else
             Return False

@@ -755,6 +755,15 @@ Partial Class ReportBuilderForm
         CType(Me.FilterTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TimeoutTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EnableCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The second group list of the SSL part, under the list it filters with, and the file list the
+        ' picker fills; no piece created them.
+        Me.AltGroupSelector = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.AltGroupSelector.Location = New System.Drawing.Point(13, 84)
+        Me.AltGroupSelector.Size = New System.Drawing.Size(302, 20)
+        Me.SslGroup.Controls.Add(Me.AltGroupSelector)
+        Me.FilePicker = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.FilePicker.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Controls.Add(Me.FilePicker)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -52,6 +52,8 @@ Partial Public NotInheritable Class ReportBuilderForm
     Friend WithEvents DomainLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ExcludeSelector As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents AltGroupSelector As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents FilePicker As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents HintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ColumnSelector As DevExpress.XtraEditors.CheckedComboBoxEdit

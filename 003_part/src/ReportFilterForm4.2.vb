@@ -78,4 +78,12 @@ Partial NotInheritable Class ReportFilterForm4
         Catch ex As Exception
         End Try
     End Sub
+    Friend WithEvents OptionsPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbup_06 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CompanyCodesEdit As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents RichTextEdit12 As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LabelInfo12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbCode_06 As DevExpress.XtraEditors.CheckedComboBoxEdit
 End Class

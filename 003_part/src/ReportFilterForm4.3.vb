@@ -47,16 +47,16 @@ Partial Public NotInheritable Class ReportFilterForm4
             ' unchanged state.
             FilterCombo.CheckAll()
 
-            GroupCombo.Tag = CallerVerifier.GetString2(-1143704616)
-            GridHelper.BindCheckedComboBoxToQuery(GroupCombo, GroupCombo.Tag, CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144123753))
+            TypeCombo.Tag = CallerVerifier.GetString2(-1143704616)
+            GridHelper.BindCheckedComboBoxToQuery(TypeCombo, TypeCombo.Tag, CallerVerifier.GetString2(-1144146045), CallerVerifier.GetString2(-1144123753))
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143704742) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144100262)
-            GroupCombo.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
-            GroupCombo.RefreshEditValue()
+            TypeCombo.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144066343), False)
+            TypeCombo.RefreshEditValue()
 
-            SecondFilterCombo.Tag = CallerVerifier.GetString2(-1143704327)
-            GridHelper.BindCheckedComboBoxToQuery(SecondFilterCombo, SecondFilterCombo.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
-            SecondFilterCombo.CheckAll()
+            LevelCombo.Tag = CallerVerifier.GetString2(-1143704327)
+            GridHelper.BindCheckedComboBoxToQuery(LevelCombo, LevelCombo.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144105735))
+            LevelCombo.CheckAll()
 
             Dim categoryFilter As String = String.Empty
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144841328), False) And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144841371), String.Empty).ToString.Length > 0 Then categoryFilter = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144841371), String.Empty).ToString.Replace(";", ",")
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class ReportFilterForm4
     End Function
 
     Private Function IsSecondListUnchanged() As Boolean
-        If SecondFilterCombo.Properties.Items.Count = Me._secondFilterSelectedCount Then Return True Else Return False
+        If LevelCombo.Properties.Items.Count = Me._secondFilterSelectedCount Then Return True Else Return False
     End Function
 
 End Class

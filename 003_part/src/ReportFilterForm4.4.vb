@@ -6,8 +6,8 @@ Partial Public NotInheritable Class ReportFilterForm4
     ''' <summary>
     ''' Exports the two business areas into two fixed-width text files: posting lines go to the file
     ''' named in PathEdit, partner lines to the file named in UserNameEdit. AutoStartCheck turns the
-    ''' left area on and RightSideCheck the right one. A row that fails a check is not written; a
-    ''' message for it is appended to _defaultFilter, and ErrorLogEdit shows that text at the end.
+    ''' left area on and AdvancedCheck the right one. A row that fails a check is not written; a
+    ''' message for it is appended to _defaultFilter, and NotesMemo shows that text at the end.
     ''' </summary>
     Private Sub ExportRecords(sender As Object, e As EventArgs)
         ' Disabled for the whole run. The outermost Finally turns it back on on every path,
@@ -59,9 +59,9 @@ Partial Public NotInheritable Class ReportFilterForm4
             _defaultFilter = String.Empty
             Try
                 If Not SynchronizeTables() Then
-                    ' If synchronising fails, ErrorLogEdit shows what _defaultFilter holds at this
+                    ' If synchronising fails, NotesMemo shows what _defaultFilter holds at this
                     ' point, which starts from the reset above. No file has been opened yet.
-                    ErrorLogEdit.Text = _defaultFilter
+                    NotesMemo.Text = _defaultFilter
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143703669)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                 accountTotal = 0
                 Dim contactLine As String = String.Empty
 
-                ErrorLogEdit.Text = String.Empty
+                NotesMemo.Text = String.Empty
                 recordNo = 0
 
                 ' The left area runs first. Its record numbers come before the right area's in the
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                                                     ' the detail's id, then a joining string, then the
                                                     ' header description. CInt needs that detail field
                                                     ' to hold a value convertible to Integer.
-                                                    lineText = lineText & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144105497)).ToString, 7, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144104207)).ToString, 2, True) & _fallbackTitle & TextUtil.PadField(SqlClauseBuilder.FindRowValue(LeftLookupTable, CallerVerifier.GetString2(-1144227789), CInt(detailRow(CallerVerifier.GetString2(-1144484059)))) & CallerVerifier.GetString2(-1144120496) & headerRow(CallerVerifier.GetString2(-1144102463)), 40, True) & _fallbackTitle
+                                                    lineText = lineText & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144105497)).ToString, 7, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144104207)).ToString, 2, True) & _fallbackTitle & TextUtil.PadField(SqlClauseBuilder.FindRowValue(LeftReferenceTable, CallerVerifier.GetString2(-1144227789), CInt(detailRow(CallerVerifier.GetString2(-1144484059)))) & CallerVerifier.GetString2(-1144120496) & headerRow(CallerVerifier.GetString2(-1144102463)), 40, True) & _fallbackTitle
                                                     lineText = lineText & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144246894)).ToString, 13, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144124964)).ToString, 15, True) & _fallbackTitle & TextUtil.PadField(PortEdit.Text, 1, True) & _fallbackTitle
                                                     If sign = -1 Then
                                                         ' AwayFromZero rounds a Decimal 2.345 to 2.35, where
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                                                 If Not AppHelper.IsNullOrEmptyValue(detailRow(CallerVerifier.GetString2(-1143398230))) Then
                                                     lineText = TextUtil.PadField(DelayEdit.Text, 2, True) & _fallbackTitle & TextUtil.PadField(recordNo.ToString, 9, True) & _fallbackTitle & Format(headerRow(CallerVerifier.GetString2(-1144099425)), AccountEdit.Text).ToString.PadRight(8, " "c) & _fallbackTitle
                                                     lineText = lineText & TextUtil.PadField(ThresholdEdit.Text, 2, True) & _fallbackTitle & TextUtil.PadField(detailRow(CallerVerifier.GetString2(-1143398230)).ToString, 30, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1143718714)).ToString, 3, True) & _fallbackTitle
-                                                    lineText = lineText & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144105497)).ToString, 7, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144104207)).ToString, 2, True) & _fallbackTitle & TextUtil.PadField(SqlClauseBuilder.FindRowValue(LeftLookupTable, CallerVerifier.GetString2(-1144227789), CInt(detailRow(CallerVerifier.GetString2(-1144484059)))) & CallerVerifier.GetString2(-1144120496) & headerRow(CallerVerifier.GetString2(-1144102463)), 40, True) & _fallbackTitle
+                                                    lineText = lineText & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144105497)).ToString, 7, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144104207)).ToString, 2, True) & _fallbackTitle & TextUtil.PadField(SqlClauseBuilder.FindRowValue(LeftReferenceTable, CallerVerifier.GetString2(-1144227789), CInt(detailRow(CallerVerifier.GetString2(-1144484059)))) & CallerVerifier.GetString2(-1144120496) & headerRow(CallerVerifier.GetString2(-1144102463)), 40, True) & _fallbackTitle
                                                     lineText = lineText & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144246894)).ToString, 13, True) & _fallbackTitle & TextUtil.PadField(headerRow(CallerVerifier.GetString2(-1144124964)).ToString, 15, True) & _fallbackTitle & TextUtil.PadField(PortEdit.Text, 1, True) & _fallbackTitle
                                                     If sign = -1 Then
                                                         lineText = lineText & TextUtil.PadField(Math.Round(detailRow(CallerVerifier.GetString2(-1143703431)), 2, MidpointRounding.AwayFromZero).ToString, 14, False) & _fallbackTitle & New String(" "c, 14)
@@ -316,9 +316,9 @@ Partial Public NotInheritable Class ReportFilterForm4
                     End If
 
                     ' Account section. Each account row is written together with its matching rows
-                    ' from LeftAccountDetailTable, and record numbers continue from the header
+                    ' from LeftBalanceTable, and record numbers continue from the header
                     ' section.
-                    If LeftAccountTable IsNot Nothing And LeftAccountDetailTable IsNot Nothing Then
+                    If LeftAccountTable IsNot Nothing And LeftBalanceTable IsNot Nothing Then
 
                         ImportProgress.Properties.Step = 1
                         ImportProgress.Properties.PercentView = True
@@ -357,7 +357,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                                         ' account's matching rows.
                                         accountTotal = 0
                                         If sign = -1 Then sign = 1 Else sign = -1
-                                        For Each accountDetailRow In LeftAccountDetailTable.Rows
+                                        For Each accountDetailRow In LeftBalanceTable.Rows
                                             ' Rows are matched on the same key field name in both
                                             ' tables.
                                             If accountRow(CallerVerifier.GetString2(-1143702722)) = accountDetailRow(CallerVerifier.GetString2(-1143702722)) Then
@@ -451,7 +451,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                 ' The right area repeats the left area's layout. The first field comes from
                 ' RetryEdit instead of DelayEdit, and the type code from TimeoutEdit instead of
                 ' PortEdit.
-                If RightSideCheck.Checked Then
+                If AdvancedCheck.Checked Then
                     If RightHeaderTable IsNot Nothing And RightSummaryTable IsNot Nothing Then
 
                         ImportProgress.Properties.Step = 1
@@ -730,13 +730,13 @@ Partial Public NotInheritable Class ReportFilterForm4
 
                 ' On success the collected messages are shown. The Finally below decides whether
                 ' to warn based on this text.
-                ErrorLogEdit.Text = _defaultFilter
+                NotesMemo.Text = _defaultFilter
             Catch ex As Exception
                 ' Lines written before the error stay in both files. The message shows for 10
                 ' seconds, and the streams are still flushed and closed so the partial output is
                 ' kept.
                 GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
-                ErrorLogEdit.Text = _defaultFilter
+                NotesMemo.Text = _defaultFilter
                 mainWriter.Flush()
                 mainStream.Flush()
                 mainStream.Close()
@@ -754,7 +754,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                 End Try
 
                 ' A warning appears when any row was reported, on success or after an error.
-                If ErrorLogEdit.Text.Length > 0 Then
+                If NotesMemo.Text.Length > 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143716184)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
                 ' Both paths are handed to OpenFileIfNotEmpty only when EnableCheck is ticked.
@@ -766,7 +766,7 @@ Partial Public NotInheritable Class ReportFilterForm4
         Catch ex As Exception
             ' Reached for failures outside the inner block, such as an unknown encoding name or a
             ' path that cannot be created. In that case no file has been opened.
-            ErrorLogEdit.Text = _defaultFilter
+            NotesMemo.Text = _defaultFilter
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Always runs, including after the early Exit Sub and after both catches.

@@ -117,8 +117,8 @@ Partial Public NotInheritable Class ReportFilterForm4
                 If FilterCombo.EditValue.ToString.Length > 0 Then
                     _currentFileName = CallerVerifier.GetString2(-1143733800) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1143711903) &
                            AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144100262) &
-                           IIf(FirstModeCombo.EditValue.ToString.Length > 0,
-                               CallerVerifier.GetString2(-1143711936) & FirstModeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144155616),
+                           IIf(CategoryCombo.EditValue.ToString.Length > 0,
+                               CallerVerifier.GetString2(-1143711936) & CategoryCombo.EditValue.ToString & CallerVerifier.GetString2(-1144155616),
                                CallerVerifier.GetString2(-1143711939)) &
                            IIf(IsFirstListUnchanged(), String.Empty,
                                CallerVerifier.GetString2(-1143715326) & FilterCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
@@ -131,8 +131,8 @@ Partial Public NotInheritable Class ReportFilterForm4
 
                     _currentFileName = CallerVerifier.GetString2(-1143733399) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1143711903) &
                            AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144219520) &
-                           IIf(FirstModeCombo.EditValue.ToString.Length > 0,
-                               CallerVerifier.GetString2(-1143711936) & FirstModeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144155616),
+                           IIf(CategoryCombo.EditValue.ToString.Length > 0,
+                               CallerVerifier.GetString2(-1143711936) & CategoryCombo.EditValue.ToString & CallerVerifier.GetString2(-1144155616),
                                CallerVerifier.GetString2(-1143711939)) &
                            IIf(IsFirstListUnchanged(), String.Empty,
                                CallerVerifier.GetString2(-1143715326) & FilterCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
@@ -145,19 +145,19 @@ Partial Public NotInheritable Class ReportFilterForm4
                 End If
             End If
 
-            If SecondAutoStartCheck.Checked Then
-                If SecondFilterCombo.EditValue.ToString.Length > 0 Then
+            If AdvancedCheck.Checked Then
+                If LevelCombo.EditValue.ToString.Length > 0 Then
                     _currentFileName = CallerVerifier.GetString2(-1143732704) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710317), CallerVerifier.GetString2(-1144099316)) &
                            CallerVerifier.GetString2(-1143710348) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710451), CallerVerifier.GetString2(-1144099316)) &
                            CallerVerifier.GetString2(-1143709974) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710040), CallerVerifier.GetString2(-1144099316)) &
                            CallerVerifier.GetString2(-1143710073) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143710115), CallerVerifier.GetString2(-1144099316)) &
                            CallerVerifier.GetString2(-1143710150) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1144790235) &
                            AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144100262) &
-                           IIf(SecondGeneralOptionsCombo.EditValue.ToString.Length > 0,
-                               CallerVerifier.GetString2(-1144963560) & SecondGeneralOptionsCombo.EditValue.ToString & CallerVerifier.GetString2(-1144051193),
+                           IIf(TypeCombo.EditValue.ToString.Length > 0,
+                               CallerVerifier.GetString2(-1144963560) & TypeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144051193),
                                CallerVerifier.GetString2(-1143709916)) &
                            IIf(IsSecondListUnchanged(), String.Empty,
-                               CallerVerifier.GetString2(-1144963513) & SecondFilterCombo.EditValue & CallerVerifier.GetString2(-1144051193))
+                               CallerVerifier.GetString2(-1144963513) & LevelCombo.EditValue & CallerVerifier.GetString2(-1144051193))
                     RightHeaderTable = DataAccess2.FillDataTable(_currentFileName, CallerVerifier.GetString2(-1144031639))
                     If Not RightHeaderTable Is Nothing Then
                         RightHeaderTable.PrimaryKey = {RightHeaderTable.Columns(CallerVerifier.GetString2(-1144279418))}
@@ -177,18 +177,18 @@ Partial Public NotInheritable Class ReportFilterForm4
                     Next
                 End If
 
-                If SecondFilterCombo.EditValue.ToString.Length > 0 Then
+                If LevelCombo.EditValue.ToString.Length > 0 Then
                     _currentFileName = CallerVerifier.GetString2(-1143725991) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1143725405) &
                            FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1143725422) & FormLauncher.ColorSchemeIndex &
                            CallerVerifier.GetString2(-1143725496) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143725523), CallerVerifier.GetString2(-1144099316)) &
                            CallerVerifier.GetString2(-1143725553) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1144790235) &
                            AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144100262) &
-                           IIf(SecondGeneralOptionsCombo.EditValue.ToString.Length > 0,
-                               CallerVerifier.GetString2(-1144963560) & SecondGeneralOptionsCombo.EditValue.ToString & CallerVerifier.GetString2(-1144051193),
+                           IIf(TypeCombo.EditValue.ToString.Length > 0,
+                               CallerVerifier.GetString2(-1144963560) & TypeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144051193),
                                CallerVerifier.GetString2(-1143709916)) &
                            CallerVerifier.GetString2(-1143725285) &
                            IIf(IsSecondListUnchanged(), String.Empty,
-                               CallerVerifier.GetString2(-1143724855) & SecondFilterCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
+                               CallerVerifier.GetString2(-1143724855) & LevelCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
                            CallerVerifier.GetString2(-1143724884)
                     RightItemTable = DataAccess2.FillDataTable(_currentFileName, CallerVerifier.GetString2(-1144031639))
                     If Not RightItemTable Is Nothing Then
@@ -206,16 +206,16 @@ Partial Public NotInheritable Class ReportFilterForm4
                 DataAccess.AddDecimalColumn(RightSummaryTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
                 For Each row As DataRow In RightSummaryTable.Rows : DataAccess.FillNullColumnsWithDefaults(row, False) : Next
 
-                If SecondGeneralOptionsCombo.EditValue.ToString.Length > 0 Then
+                If TypeCombo.EditValue.ToString.Length > 0 Then
                     _currentFileName = CallerVerifier.GetString2(-1143732136) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) &
                            CallerVerifier.GetString2(-1143724715) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1144790235) &
                            AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144100262) &
-                           IIf(SecondGeneralOptionsCombo.EditValue.ToString.Length > 0,
-                               CallerVerifier.GetString2(-1144963560) & SecondGeneralOptionsCombo.EditValue.ToString & CallerVerifier.GetString2(-1144051193),
+                           IIf(TypeCombo.EditValue.ToString.Length > 0,
+                               CallerVerifier.GetString2(-1144963560) & TypeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144051193),
                                CallerVerifier.GetString2(-1143709916)) &
                            CallerVerifier.GetString2(-1143725285) &
                            IIf(IsSecondListUnchanged(), String.Empty,
-                               CallerVerifier.GetString2(-1144963513) & SecondFilterCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
+                               CallerVerifier.GetString2(-1144963513) & LevelCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
                            CallerVerifier.GetString2(-1143731823) &
                            DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) &
                            CallerVerifier.GetString2(-1143723604) & CallerVerifier.GetString2(-1143723647)
@@ -226,14 +226,14 @@ Partial Public NotInheritable Class ReportFilterForm4
                     End If
                 End If
 
-                If SecondFilterCombo.EditValue.ToString.Length > 0 Then
+                If LevelCombo.EditValue.ToString.Length > 0 Then
                     _currentFileName = CallerVerifier.GetString2(-1143723709) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1143723198) &
                            AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144100262) &
                            IIf(ModeCombo.EditValue.ToString.Length > 0,
                                CallerVerifier.GetString2(-1143723220) & ModeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144155616),
                                CallerVerifier.GetString2(-1143723237)) &
                            IIf(IsSecondListUnchanged(), String.Empty,
-                               CallerVerifier.GetString2(-1144963513) & SecondFilterCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
+                               CallerVerifier.GetString2(-1144963513) & LevelCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
                            CallerVerifier.GetString2(-1143722768)
                     RightAccountTable = DataAccess2.FillDataTable(_currentFileName, CallerVerifier.GetString2(-1143722799))
                     If Not RightAccountTable Is Nothing Then
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                                CallerVerifier.GetString2(-1143723220) & ModeCombo.EditValue.ToString & CallerVerifier.GetString2(-1144155616),
                                CallerVerifier.GetString2(-1143723237)) &
                            IIf(IsSecondListUnchanged(), String.Empty,
-                               CallerVerifier.GetString2(-1143715326) & SecondFilterCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
+                               CallerVerifier.GetString2(-1143715326) & LevelCombo.EditValue & CallerVerifier.GetString2(-1144051193)) &
                            CallerVerifier.GetString2(-1143721989)
                     RightBalanceTable = DataAccess2.FillDataTable(_currentFileName, CallerVerifier.GetString2(-1143722072))
                     If Not RightBalanceTable Is Nothing Then

@@ -724,6 +724,19 @@ Partial Public NotInheritable Class ReportFilterForm4
         Me.PagesTab.ResumeLayout(False)
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EnableCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The controls the other pieces' code uses that no piece creates, in one scrolling panel.
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel() With {.Dock = System.Windows.Forms.DockStyle.Bottom, .Height = 120, .AutoScroll = True}
+        Me.OptionsPanel = New DevExpress.XtraEditors.PanelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbup_06 = New DevExpress.XtraEditors.CheckEdit()
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.CompanyCodesEdit = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.RichTextEdit12 = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LabelInfo12 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbCode_06 = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.OptionsPanel, Me.LabelControl2, Me.cbup_06, Me.TextEdit1, Me.CompanyCodesEdit, Me.RichTextEdit12,
+            Me.LabelInfo12, Me.cbCode_06})
+        Me.Controls.Add(layout)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

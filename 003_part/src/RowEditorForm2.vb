@@ -150,12 +150,12 @@ Public Class RowEditorForm2
             ' If neither parent is registered, nt stays Nothing and the calls below throw into the
             ' Catch.
             If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                nt = ServiceRegistry.GetSlot35().DetailGridView
+                nt = ServiceRegistry.GetSlot35().RecordsView
                 kho = ServiceRegistry.GetSlot35().StoreId
                 userid = ServiceRegistry.GetSlot35().UserId
             End If
             If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                nt = ServiceRegistry.GetSlot37().DetailGridView
+                nt = ServiceRegistry.GetSlot37().RecordsView
                 kho = ServiceRegistry.GetSlot37().StoreId
                 userid = ServiceRegistry.GetSlot37().UserId
             End If
@@ -221,10 +221,10 @@ Public Class RowEditorForm2
             Dim userid As Integer
             If Not ServiceRegistry.GetSlot35() Is Nothing Then
                 ' A caption that is not a number makes CInt throw into the outer Catch.
-                DefaultCopies = CInt(ServiceRegistry.GetSlot35().CopiesItem.Caption)
+                DefaultCopies = CInt(ServiceRegistry.GetSlot35().ExpectedCountItem.Caption)
             End If
             If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                DefaultCopies = CInt(ServiceRegistry.GetSlot37().CopiesItem.Caption)
+                DefaultCopies = CInt(ServiceRegistry.GetSlot37().TargetCountItem.Caption)
             End If
 
             ' Cancel or non-numeric input fails the Integer conversion and ends in the outer
@@ -236,12 +236,12 @@ Public Class RowEditorForm2
                 Exit Sub
             End If
             If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                nt = ServiceRegistry.GetSlot35().DetailGridView
+                nt = ServiceRegistry.GetSlot35().RecordsView
                 kho = ServiceRegistry.GetSlot35().StoreId
                 userid = ServiceRegistry.GetSlot35().UserId
             End If
             If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                nt = ServiceRegistry.GetSlot37().DetailGridView
+                nt = ServiceRegistry.GetSlot37().RecordsView
                 kho = ServiceRegistry.GetSlot37().StoreId
                 userid = ServiceRegistry.GetSlot37().UserId
             End If
@@ -326,10 +326,10 @@ Public Class RowEditorForm2
                 GridHelper.CollectLeafRowHandles(GridView1, GridView1.FocusedRowHandle, list, True)
                 GridView1.ClearSelection()
                 If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                    DefaultCopies = CInt(ServiceRegistry.GetSlot35().CopiesItem.Caption)
+                    DefaultCopies = CInt(ServiceRegistry.GetSlot35().ExpectedCountItem.Caption)
                 End If
                 If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                    DefaultCopies = CInt(ServiceRegistry.GetSlot37().CopiesItem.Caption)
+                    DefaultCopies = CInt(ServiceRegistry.GetSlot37().TargetCountItem.Caption)
                 End If
 
                 Dim num As Integer = InputBox(TranslationModule.Translate("Số phiếu: "), TranslationModule.Translate("Điều phiếu"), DefaultCopies, 300, 300)

@@ -128,6 +128,18 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         public void BestFitColumns() { if (Table != null) Table.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells); }
         public void BestFitColumns(bool onlyVisibleRows) { BestFitColumns(); }
+        // Copies the selected rows' shown cells to the clipboard as tab-separated lines, the headers
+        // first when OptionsClipboard asks for them.
+        public void CopyToClipboard()
+        {
+            var columns = VisibleColumns;
+            var text = new System.Text.StringBuilder();
+            if (OptionsClipboard.CopyColumnHeaders == DefaultBoolean.True)
+                text.AppendLine(string.Join("\t", columns.Select(c => c.GetCaption())));
+            foreach (int rowHandle in GetSelectedRows())
+                text.AppendLine(string.Join("\t", columns.Select(c => GetRowCellDisplayText(rowHandle, c))));
+            if (text.Length > 0) Clipboard.SetText(text.ToString());
+        }
         public void ExpandAllGroups() { }
         public void CollapseAllGroups() { }
         public int GetChildRowCount(int rowHandle) { return 0; }
