@@ -314,7 +314,7 @@ Public NotInheritable Class RecordEditForm13
 
                 ' The update is keyed by głID, so it targets the record currently shown in the
                 ' form.
-                głWartość_Dodanego_Rekordu = CStr(DataAccess2.BuildSaveSql(Me, aktTabela, głŹródło_Danych_Na_Podstawie_Uprawnień, aktTabelaStruktura, _
+                głWartość_Dodanego_Rekordu = CStr(DataAccess2.BuildUpdateSql(Me, aktTabela, głŹródło_Danych_Na_Podstawie_Uprawnień, aktTabelaStruktura, _
                                                  głListaODO, głID, Nothing, Nothing, String.Empty, False, String.Empty))
 
                 DataAccess2.ExecuteNonQueryTransacted(głWartość_Dodanego_Rekordu)

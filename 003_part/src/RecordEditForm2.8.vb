@@ -62,7 +62,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     LoadRates()
                     LicenseManager.UpdateUsageDate(DateEditor.DateTime)
                     If ServiceRegistry.GetSlot13() IsNot Nothing Then
-                        Call ServiceRegistry.GetSlot13().ReloadClick(Nothing, Nothing)
+                        Call ServiceRegistry.GetSlot13().RefreshGrid(Nothing, Nothing)
                         If _linkedView IsNot Nothing Then UpdateCounters()
                     End If
                     OriginalId = CInt(FirstLookUp.EditValue)

@@ -127,8 +127,8 @@ Public NotInheritable Class RecordEditorForm10
                 ' shown. A DBNull there sets SelectedId to 0, which drops the WHERE clause and
                 ' lists every row of the table. When slot 65 is empty, SelectedId keeps whatever
                 ' value it already had.
-                If ServiceRegistry.GetSlot65().GridView.GetRowCellValue(ServiceRegistry.GetSlot65().GridView.FocusedRowHandle, ServiceRegistry.GetSlot65().GridView.Columns.ColumnByFieldName("Id_TB")) IsNot DBNull.Value Then
-                    SelectedId = CInt(ServiceRegistry.GetSlot65().GridView.GetRowCellValue(ServiceRegistry.GetSlot65().GridView.FocusedRowHandle, ServiceRegistry.GetSlot65().GridView.Columns("Id_TB")))
+                If ServiceRegistry.GetSlot65().MainView.GetRowCellValue(ServiceRegistry.GetSlot65().MainView.FocusedRowHandle, ServiceRegistry.GetSlot65().MainView.Columns.ColumnByFieldName("Id_TB")) IsNot DBNull.Value Then
+                    SelectedId = CInt(ServiceRegistry.GetSlot65().MainView.GetRowCellValue(ServiceRegistry.GetSlot65().MainView.FocusedRowHandle, ServiceRegistry.GetSlot65().MainView.Columns("Id_TB")))
                 Else
                     SelectedId = 0
                 End If
@@ -340,7 +340,7 @@ Public NotInheritable Class RecordEditorForm10
             End If
             If ServiceRegistry.GetSlot65() IsNot Nothing Then
                 If GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_CanCuoc")) = 1 Then
-                    GridView.SetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_NhanVienNhan"), ServiceRegistry.GetSlot65().GridView.GetRowCellValue(ServiceRegistry.GetSlot65().GridView.FocusedRowHandle, ServiceRegistry.GetSlot65().GridView.Columns("Id_NV")))
+                    GridView.SetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_NhanVienNhan"), ServiceRegistry.GetSlot65().MainView.GetRowCellValue(ServiceRegistry.GetSlot65().MainView.FocusedRowHandle, ServiceRegistry.GetSlot65().MainView.Columns("Id_NV")))
                 End If
             End If
         Catch

@@ -131,8 +131,8 @@ Public NotInheritable Class RecordGridForm28
             If ServiceRegistry.GetSlot54() IsNot Nothing Then
                 ' Takes the category id from the parent's focused row, and a DBNull cell gives 0.
                 ' With no parent window, _selectedId keeps whatever value it already had.
-                If ServiceRegistry.GetSlot54().GridView.GetRowCellValue(ServiceRegistry.GetSlot54().GridView.FocusedRowHandle, ServiceRegistry.GetSlot54().GridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549))) IsNot DBNull.Value Then
-                    _selectedId = ServiceRegistry.GetSlot54().GridView.GetRowCellValue(ServiceRegistry.GetSlot54().GridView.FocusedRowHandle, ServiceRegistry.GetSlot54().GridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549)))
+                If ServiceRegistry.GetSlot54().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot54().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot54().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549))) IsNot DBNull.Value Then
+                    _selectedId = ServiceRegistry.GetSlot54().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot54().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot54().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549)))
                 Else
                     _selectedId = 0
                 End If
@@ -342,7 +342,7 @@ Public NotInheritable Class RecordGridForm28
             If _selectedId > 0 Then RecordGridView.SetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144429549)), _selectedId)
             ' Only when the second column holds 1 is the third column copied from the parent's
             ' focused row. Any exception is swallowed and the row keeps its defaults.
-            If ServiceRegistry.GetSlot54() IsNot Nothing Then If RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then RecordGridView.SetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot54().GridView.GetRowCellValue(ServiceRegistry.GetSlot54().GridView.FocusedRowHandle, ServiceRegistry.GetSlot54().GridView.Columns(CallerVerifier.GetString2(-1144249907))))
+            If ServiceRegistry.GetSlot54() IsNot Nothing Then If RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then RecordGridView.SetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot54().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot54().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot54().MainGridView.Columns(CallerVerifier.GetString2(-1144249907))))
         Catch
         End Try
     End Sub

@@ -138,8 +138,8 @@ Public NotInheritable Class RecordGridForm40
     Public Sub RunQuery()
         Try
             If ServiceRegistry.GetSlot63() IsNot Nothing Then
-                If ServiceRegistry.GetSlot63().DataGridView.GetRowCellValue(ServiceRegistry.GetSlot63().DataGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().DataGridView.Columns.ColumnByFieldName("Ojcodic")) IsNot DBNull.Value Then
-                    ParentId = CInt(ServiceRegistry.GetSlot63().DataGridView.GetRowCellValue(ServiceRegistry.GetSlot63().DataGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().DataGridView.Columns.Item("Ojcodic")))
+                If ServiceRegistry.GetSlot63().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot63().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().MainGridView.Columns.ColumnByFieldName("Ojcodic")) IsNot DBNull.Value Then
+                    ParentId = CInt(ServiceRegistry.GetSlot63().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot63().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().MainGridView.Columns.Item("Ojcodic")))
                 Else
                     ParentId = 0
                 End If
@@ -339,7 +339,7 @@ Public NotInheritable Class RecordGridForm40
             If ParentId > 0 Then DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item("Ojcodic"), ParentId)
             If ServiceRegistry.GetSlot63() IsNot Nothing Then
                 If DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item("scorta")) = 1 Then
-                    DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot63().DataGridView.GetRowCellValue(ServiceRegistry.GetSlot63().DataGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().DataGridView.Columns.Item(CallerVerifier.GetString2(-1144249907))))
+                    DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot63().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot63().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().MainGridView.Columns.Item(CallerVerifier.GetString2(-1144249907))))
                 End If
             End If
         Catch ex As Exception

@@ -498,8 +498,8 @@ Public NotInheritable Class RecordGridForm53
             If Not ServiceRegistry.GetSlot62() Is Nothing Then
                 ' Copies the master values into the new row when the master flag is set
                 If (GrigliaGridView.GetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("cMaster"))) = 1 Then
-                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("Descrizione"), ServiceRegistry.GetSlot62().TablericaView.GetRowCellValue(ServiceRegistry.GetSlot62().TablericaView.FocusedRowHandle, ServiceRegistry.GetSlot62().TablericaView.Columns("DescrizioneMaster")))
-                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("DescrizioneEstesa"), ServiceRegistry.GetSlot62().TablericaView.GetRowCellValue(ServiceRegistry.GetSlot62().TablericaView.FocusedRowHandle, ServiceRegistry.GetSlot62().TablericaView.Columns("DescrizioneMaster")))
+                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("Descrizione"), ServiceRegistry.GetSlot62()._gridView.GetRowCellValue(ServiceRegistry.GetSlot62()._gridView.FocusedRowHandle, ServiceRegistry.GetSlot62()._gridView.Columns("DescrizioneMaster")))
+                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("DescrizioneEstesa"), ServiceRegistry.GetSlot62()._gridView.GetRowCellValue(ServiceRegistry.GetSlot62()._gridView.FocusedRowHandle, ServiceRegistry.GetSlot62()._gridView.Columns("DescrizioneMaster")))
                 End If
             End If
 

@@ -247,7 +247,7 @@ Public NotInheritable Class RecordGridForm62
             ' The item is disabled while saving so that a second click cannot start another save.
             ' Finally re-enables it.
             PrintItem.Enabled = False
-            If GridHelper.SaveGridChanges(Me, Me.GridView, Tb, Parent_Key, FormCaption, sys, ColNames, ShowHideColumns, ModifiedRows, Nothing, Nothing, True) Then
+            If GridHelper.SaveModifiedGridRows(Me, Me.GridView, Tb, Parent_Key, FormCaption, sys, ColNames, ShowHideColumns, ModifiedRows, Nothing, Nothing, True) Then
                 ' The reload happens only after GridHelper.SaveGridChanges reports success.
                 If RebindData Then LoadData()
             End If

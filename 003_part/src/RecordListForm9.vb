@@ -265,7 +265,7 @@ Public NotInheritable Class RecordListForm9
             ' Disabled while saving so a second click cannot start another save; the Finally block
             ' re-enables it even on failure.
             SaveItem.Enabled = False
-            If GridHelper.SaveGridChanges(Me, GridView, MenuId, TabelInduk, kolomValue, solbetorSetData, clValueNew, clRowInduk, clProsesData, Nothing, Nothing, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, GridView, MenuId, TabelInduk, kolomValue, solbetorSetData, clValueNew, clRowInduk, clProsesData, Nothing, Nothing, False) Then
                 apakahData = True
                 If reload Then ReloadItem_ItemClick(Nothing, Nothing)
             End If

@@ -386,7 +386,7 @@ Public Class RecordsForm10
                 Return
             End If
 
-            Dim targetView As GridView = ServiceRegistry.GetSlot57().DetailGridView
+            Dim targetView As GridView = ServiceRegistry.GetSlot57().GridView1
             ' Any edit pending in the target grid is committed before rows are appended after it.
             targetView.CloseEditor()
             targetView.UpdateCurrentRow()

@@ -15,6 +15,8 @@ Public NotInheritable Class RsaDemoForm
     Dim uEncode As New UTF8Encoding()
     Dim LastCipherText As String
     Dim oDataSet As New DataSet
+    ' The folder App_Data lies in: the program's own folder; no piece declared it.
+    Dim mServerpath As String = Application.StartupPath & IO.Path.DirectorySeparatorChar
 
     Private Sub GenerateButton_Click(sender As Object, e As EventArgs) Handles GenerateButton.Click
 

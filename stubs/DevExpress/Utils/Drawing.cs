@@ -56,3 +56,13 @@ namespace DevExpress.Utils.Behaviors
         public void EndInit() { }
     }
 }
+
+namespace DevExpress.Utils.Paint
+{
+    // The painter the controls draw with. WinForms here always draws with GDI+, so forcing it leaves
+    // nothing to switch.
+    public static class XPaint
+    {
+        public static void ForceGDIPlusPaint() { }
+    }
+}

@@ -12,6 +12,8 @@ namespace DevExpress.XtraPdfViewer.Bars
     // Links the command items to the control they act on.
     public class PdfBarController : Component, ISupportInitialize
     {
+        public PdfBarController() { }
+        public PdfBarController(IContainer container) { if (container != null) container.Add(this); }
         public List<BarItem> BarItems { get; } = new List<BarItem>();
         public Control Control { get; set; }
         public void BeginInit() { }

@@ -12,7 +12,11 @@ namespace DevExpress.XtraReports.UserDesigner
     public enum ToolboxType { None, Standard, Custom }
 
     public class CommandBarItem : BarButtonItem { public ReportCommand Command { get; set; } }
-    public class CommandColorBarItem : BarButtonItem { public ReportCommand Command { get; set; } }
+    public class CommandColorBarItem : BarButtonItem
+    {
+        public ReportCommand Command { get; set; }
+        public DevExpress.Utils.DefaultBoolean CloseSubMenuOnClickMode { get; set; }
+    }
     public class CommandBarCheckItem : BarCheckItem
     {
         public ReportCommand CheckedCommand { get; set; }
@@ -29,7 +33,11 @@ namespace DevExpress.XtraReports.UserDesigner
         public bool ShowToolbars { get; set; }
     }
     public class DesignRepositoryItemComboBox : RepositoryItemComboBox { }
-    public class RecentlyUsedItemsComboBox : RepositoryItemComboBox { }
+    // Its drop-down list's appearance (the font the recently used fonts show in).
+    public class RecentlyUsedItemsComboBox : RepositoryItemComboBox
+    {
+        public DevExpress.Utils.AppearanceObject AppearanceDropDown { get; } = new DevExpress.Utils.AppearanceObject();
+    }
     public class DesignBar : Bar { }
     public class BarInfo
     {
@@ -53,6 +61,8 @@ namespace DevExpress.XtraReports.UserDesigner
         public BarStaticItem HintStaticItem { get; set; }
         public BarEditItem ZoomItem { get; set; }
         public List<string> Updates { get; } = new List<string>();
+        public DevExpress.Utils.ImageCollectionStreamer ImageStream { get; set; }
+        public DevExpress.Utils.DefaultBoolean TransparentEditorsMode { get; set; }
     }
 
     public class XRDesignPanelListener { public object DesignControl { get; set; } }
