@@ -98,7 +98,7 @@ Partial Public NotInheritable Class SettingsForm2
             GridHelper.BindLookUpFromFile(StyleLookUp, CStr(StyleLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
 
-            GetLookUpEdit51.Tag = CallerVerifier.GetString2(-1144288351) & _
+            lookUpEdit51.Tag = CallerVerifier.GetString2(-1144288351) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142062113)) & _
                 CallerVerifier.GetString2(-1142274882) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142062376)) & _
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class SettingsForm2
                 CallerVerifier.GetString2(-1144288223) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142274989)) & _
                 CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit51, CStr(GetLookUpEdit51.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(lookUpEdit51, CStr(lookUpEdit51.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
             GetLookUpEdit3.Tag = CallerVerifier.GetString2(-1144288351) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142062113)) & _
                 CallerVerifier.GetString2(-1142274882) & _
@@ -168,8 +168,8 @@ Partial Public NotInheritable Class SettingsForm2
 
             ' These are the same two values as above, applied to a second pair of labels. Empty
             ' values again keep the designer text.
-            If _pendingLookupValue.Length > 0 Then GetLabelControl79.Text = _pendingLookupValue
-            If _lastSearchText.Length > 0 Then GetLabelControl81.Text = _lastSearchText
+            If _pendingLookupValue.Length > 0 Then _labelControl79.Text = _pendingLookupValue
+            If _lastSearchText.Length > 0 Then _labelControl81.Text = _lastSearchText
 
             RefreshPrimaryList(String.Empty)
             RefreshSecondaryList(String.Empty)
@@ -213,17 +213,17 @@ Partial Public NotInheritable Class SettingsForm2
             LookUpGetter30.Tag = sharedTag
             GridHelper.BindLookUpFromFile(LookUpGetter30, CStr(LookUpGetter30.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
-            OptionLookUpEdit1.Tag = sharedTag
-            GridHelper.BindLookUpFromFile(OptionLookUpEdit1, CStr(OptionLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            _lookUpEdit7.Tag = sharedTag
+            GridHelper.BindLookUpFromFile(_lookUpEdit7, CStr(_lookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
-            OptionLookUpEdit2.Tag = sharedTag
-            GridHelper.BindLookUpFromFile(OptionLookUpEdit2, CStr(OptionLookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            _lookUpEdit1.Tag = sharedTag
+            GridHelper.BindLookUpFromFile(_lookUpEdit1, CStr(_lookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
-            OptionLookUpEdit3.Tag = sharedTag
-            GridHelper.BindLookUpFromFile(OptionLookUpEdit3, CStr(OptionLookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            _lookUpEdit2.Tag = sharedTag
+            GridHelper.BindLookUpFromFile(_lookUpEdit2, CStr(_lookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
-            OptionLookUpEdit4.Tag = sharedTag
-            GridHelper.BindLookUpFromFile(OptionLookUpEdit4, CStr(OptionLookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            _lookUpEdit4.Tag = sharedTag
+            GridHelper.BindLookUpFromFile(_lookUpEdit4, CStr(_lookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
             GetLookUp1.Tag = sharedTag
             GridHelper.BindLookUpFromFile(GetLookUp1, CStr(GetLookUp1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
@@ -342,6 +342,24 @@ Partial Public NotInheritable Class SettingsForm2
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' Binds a ";"-separated value list, as ExportSettings joins it from the grid, to the items
+    ''' grid (RefreshPrimaryList) or the history grid (RefreshSecondaryList), one row per value.
+    ''' </summary>
+    Private Sub RefreshPrimaryList(ByVal values As String)
+        Try
+            ItemsGrid.DataSource = DataAccess.CreateSingleIntColumnTable(values.Split(";"c).ToList, CallerVerifier.GetString2(-1144223305))
+        Catch
+        End Try
+    End Sub
+
+    Private Sub RefreshSecondaryList(ByVal values As String)
+        Try
+            HistoryGrid.DataSource = DataAccess.CreateSingleIntColumnTable(values.Split(";"c).ToList, CallerVerifier.GetString2(-1142266790))
+        Catch
+        End Try
+    End Sub
 
     Private Sub HandleItemClick(sender As Object, e As ItemClickEventArgs)
         ExportSettings()

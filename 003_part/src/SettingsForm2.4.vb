@@ -125,7 +125,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144342837))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit1, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit7, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144112021))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit2, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit1, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143058849))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit3, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit2, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069882))
-                    Writer.WriteString(CStr(OptionCheckEdit1.Checked))
+                    Writer.WriteString(CStr(_checkEdit12.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068642))
-                    Writer.WriteString(CStr(GetLookUpEdit51.EditValue))
+                    Writer.WriteString(CStr(lookUpEdit51.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070673))
-                    Writer.WriteString(CStr(OptionLookUpEdit4.EditValue))
+                    Writer.WriteString(CStr(_lookUpEdit4.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -473,7 +473,7 @@ Partial Public NotInheritable Class SettingsForm2
                     ' lowercase hex with no prefix, even when it matches a named colour. For
                     ' example, alpha 255, red 255, green 0, blue 0 gives "ffff0000", and alpha
                     ' 255, red 18, green 52, blue 86 gives "ff123456".
-                    Writer.WriteString(GetColorEdit52.Color.Name)
+                    Writer.WriteString(_colorEdit52.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056898))
-                    Writer.WriteString(GetColorEdit54.Color.Name)
+                    Writer.WriteString(_colorEdit54.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -497,7 +497,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056960))
-                    Writer.WriteString(CStr(GetCheckEdit44.Checked))
+                    Writer.WriteString(CStr(_checkEdit44.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -529,7 +529,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056944))
-                    Writer.WriteString(GetColorEdit58.Color.Name)
+                    Writer.WriteString(_colorEdit58.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -537,7 +537,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056968))
-                    Writer.WriteString(GetColorEdit62.Color.Name)
+                    Writer.WriteString(_colorEdit62.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -545,7 +545,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057024))
-                    Writer.WriteString(GetColorEdit60.Color.Name)
+                    Writer.WriteString(_colorEdit60.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057041))
-                    Writer.WriteString(CStr(GetCheckEdit45.Checked))
+                    Writer.WriteString(CStr(_checkEdit45.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -561,7 +561,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057191))
-                    Writer.WriteString(CStr(GetTextEdit25.EditValue))
+                    Writer.WriteString(CStr(_textEdit25.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -577,7 +577,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057224))
-                    Writer.WriteString(CStr(GetSpinEdit21.EditValue))
+                    Writer.WriteString(CStr(_spinEdit21.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -585,7 +585,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057028))
-                    Writer.WriteString(GetColorEdit46.Color.Name)
+                    Writer.WriteString(_colorEdit46.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -601,7 +601,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057066))
-                    Writer.WriteString(GetColorEdit48.Color.Name)
+                    Writer.WriteString(_colorEdit48.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -609,7 +609,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057094))
-                    Writer.WriteString(CStr(GetCheckEdit43.Checked))
+                    Writer.WriteString(CStr(_checkEdit43.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -617,7 +617,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057280))
-                    Writer.WriteString(CStr(GetTextEdit33.EditValue))
+                    Writer.WriteString(CStr(_textEdit33.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -641,7 +641,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057320))
-                    Writer.WriteString(GetColorEdit41.Color.Name)
+                    Writer.WriteString(_colorEdit41.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -649,7 +649,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057292))
-                    Writer.WriteString(GetColorEdit36.Color.Name)
+                    Writer.WriteString(_colorEdit36.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -657,7 +657,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057364))
-                    Writer.WriteString(GetColorEdit38.Color.Name)
+                    Writer.WriteString(_colorEdit38.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -737,7 +737,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261475))
-                    Writer.WriteString(CStr(GetTextEdit76.EditValue))
+                    Writer.WriteString(CStr(_textEdit76.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -745,7 +745,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261531))
-                    Writer.WriteString(CStr(GetTextEdit74.EditValue))
+                    Writer.WriteString(CStr(_textEdit74.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -753,7 +753,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261556))
-                    Writer.WriteString(CStr(GetSpinEdit81.EditValue))
+                    Writer.WriteString(CStr(_spinEdit81.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -769,7 +769,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261547))
-                    Writer.WriteString(CStr(OptionTextEdit8.EditValue))
+                    Writer.WriteString(CStr(_textEdit19.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -833,7 +833,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070579))
-                    Writer.WriteString(CStr(OptionCheckEdit2.Checked))
+                    Writer.WriteString(CStr(_checkEdit4.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1001,7 +1001,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144517526))
-                    Writer.WriteString(CStr(GetCheckEdit41.Checked))
+                    Writer.WriteString(CStr(_checkEdit41.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1049,7 +1049,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069542))
-                    Writer.WriteString(CStr(GetSpinEdit14.EditValue))
+                    Writer.WriteString(CStr(_spinEdit14.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1057,7 +1057,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069590))
-                    Writer.WriteString(CStr(GetSpinEdit13.EditValue))
+                    Writer.WriteString(CStr(_spinEdit13.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1065,7 +1065,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069569))
-                    Writer.WriteString(CStr(GetSpinEdit12.EditValue))
+                    Writer.WriteString(CStr(_spinEdit12.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1089,7 +1089,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069659))
-                    Writer.WriteString(CStr(GetSpinEdit09.EditValue))
+                    Writer.WriteString(CStr(_spinEdit9.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1097,7 +1097,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069685))
-                    Writer.WriteString(CStr(GetSpinEdit08.EditValue))
+                    Writer.WriteString(CStr(_spinEdit8.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1105,7 +1105,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069672))
-                    Writer.WriteString(CStr(GetSpinEdit07.EditValue))
+                    Writer.WriteString(CStr(_spinEdit7.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1113,7 +1113,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069202))
-                    Writer.WriteString(CStr(GetSpinEdit06.EditValue))
+                    Writer.WriteString(CStr(_spinEdit6.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1121,7 +1121,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069188))
-                    Writer.WriteString(CStr(GetSpinEdit05.EditValue))
+                    Writer.WriteString(CStr(_spinEdit5.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1129,7 +1129,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069245))
-                    Writer.WriteString(CStr(GetSpinEdit04.EditValue))
+                    Writer.WriteString(CStr(_spinEdit4.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1137,7 +1137,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069231))
-                    Writer.WriteString(CStr(GetSpinEdit03.EditValue))
+                    Writer.WriteString(CStr(_spinEdit3.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1145,7 +1145,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069280))
-                    Writer.WriteString(CStr(GetSpinEdit02.EditValue))
+                    Writer.WriteString(CStr(_spinEdit2.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1177,7 +1177,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069316))
-                    Writer.WriteString(CStr(GetSpinEdit16.EditValue))
+                    Writer.WriteString(CStr(_spinEdit16.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1249,7 +1249,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068931))
-                    Writer.WriteString(CStr(GetSpinEdit32.EditValue))
+                    Writer.WriteString(CStr(_spinEdit32.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1257,7 +1257,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068989))
-                    Writer.WriteString(CStr(GetSpinEdit31.EditValue))
+                    Writer.WriteString(CStr(_spinEdit31.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1265,7 +1265,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068970))
-                    Writer.WriteString(CStr(GetSpinEdit30.EditValue))
+                    Writer.WriteString(CStr(_spinEdit30.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1273,7 +1273,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068993))
-                    Writer.WriteString(CStr(GetSpinEdit29.EditValue))
+                    Writer.WriteString(CStr(_spinEdit29.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1281,7 +1281,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069044))
-                    Writer.WriteString(CStr(GetSpinEdit28.EditValue))
+                    Writer.WriteString(CStr(_spinEdit28.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1289,7 +1289,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069040))
-                    Writer.WriteString(CStr(GetSpinEdit27.EditValue))
+                    Writer.WriteString(CStr(_spinEdit27.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1297,7 +1297,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069084))
-                    Writer.WriteString(CStr(GetSpinEdit26.EditValue))
+                    Writer.WriteString(CStr(_spinEdit26.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1305,7 +1305,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069068))
-                    Writer.WriteString(CStr(GetSpinEdit25.EditValue))
+                    Writer.WriteString(CStr(_spinEdit25.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1313,7 +1313,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069094))
-                    Writer.WriteString(CStr(GetSpinEdit24.EditValue))
+                    Writer.WriteString(CStr(_spinEdit24.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1329,7 +1329,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069123))
-                    Writer.WriteString(CStr(GetSpinEdit22.EditValue))
+                    Writer.WriteString(CStr(_spinEdit22.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1345,7 +1345,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069168))
-                    Writer.WriteString(CStr(GetSpinEdit20.EditValue))
+                    Writer.WriteString(CStr(_spinEdit20.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1353,7 +1353,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068698))
-                    Writer.WriteString(CStr(GetSpinEdit19.EditValue))
+                    Writer.WriteString(CStr(_spinEdit19.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1369,7 +1369,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068713))
-                    Writer.WriteString(CStr(GetSpinEdit17.EditValue))
+                    Writer.WriteString(CStr(_spinEdit17.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1385,7 +1385,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1142061376))
-                    Writer.WriteString(CStr(GetSpinEdit67.EditValue))
+                    Writer.WriteString(CStr(_spinEdit67.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1545,7 +1545,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054488))
-                    Writer.WriteString(OptionTextBox1.Text)
+                    Writer.WriteString(_textEdit8.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1649,7 +1649,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070209))
-                    Writer.WriteString(OptionTextBox2.Text)
+                    Writer.WriteString(_textEdit10.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1657,7 +1657,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069843))
-                    Writer.WriteString(OptionTextBox3.Text)
+                    Writer.WriteString(_textEdit13.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1705,7 +1705,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055541))
-                    Writer.WriteString(OptionTextBox4.Text)
+                    Writer.WriteString(_textEdit3.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1825,7 +1825,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068584))
-                    Writer.WriteString(GetTextEdit45.Text)
+                    Writer.WriteString(_textEdit45.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1849,7 +1849,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055456))
-                    Writer.WriteString(OptionTextBox5.Text)
+                    Writer.WriteString(_textEdit1.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1857,7 +1857,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055474))
-                    Writer.WriteString(OptionTextBox6.Text)
+                    Writer.WriteString(_textEdit2.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1865,7 +1865,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054456))
-                    Writer.WriteString(OptionTextBox7.Text)
+                    Writer.WriteString(_textEdit7.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1873,7 +1873,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054512))
-                    Writer.WriteString(OptionTextBox8.Text)
+                    Writer.WriteString(_textEdit9.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1889,7 +1889,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068122))
-                    Writer.WriteString(GetTextEdit70.Text)
+                    Writer.WriteString(_textEdit70.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1897,7 +1897,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068148))
-                    Writer.WriteString(OptionTextBox9.Text)
+                    Writer.WriteString(_textEdit16.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1929,7 +1929,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055223))
-                    Writer.WriteString(OptionTextBox10.Text)
+                    Writer.WriteString(_textEdit4.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1953,7 +1953,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010628))
-                    Writer.WriteString(CStr(OptionCheckEdit3.Checked))
+                    Writer.WriteString(CStr(_checkEdit1.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1969,7 +1969,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055242))
-                    Writer.WriteString(CStr(OptionCheckEdit4.Checked))
+                    Writer.WriteString(CStr(_checkEdit2.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1993,7 +1993,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055338))
-                    Writer.WriteString(OptionTextBox11.Text)
+                    Writer.WriteString(_textEdit5.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2001,7 +2001,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054427))
-                    Writer.WriteString(OptionTextBox12.Text)
+                    Writer.WriteString(_textEdit6.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2009,7 +2009,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054514))
-                    Writer.WriteString(CStr(OptionCheckEdit5.Checked))
+                    Writer.WriteString(CStr(_checkEdit3.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2025,7 +2025,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070644))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit6, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit3, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2033,7 +2033,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070575))
-                    Writer.WriteString(CStr(OptionCheckEdit6.Checked))
+                    Writer.WriteString(CStr(_checkEdit5.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2049,7 +2049,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070599))
-                    Writer.WriteString(CStr(OptionCheckEdit7.Checked))
+                    Writer.WriteString(CStr(_checkEdit6.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2073,7 +2073,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068616))
-                    Writer.WriteString(CStr(GetTextEdit48.EditValue))
+                    Writer.WriteString(CStr(_textEdit48.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2081,7 +2081,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068657))
-                    Writer.WriteString(CStr(GetTextEdit46.EditValue))
+                    Writer.WriteString(CStr(_textEdit46.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2089,7 +2089,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070226))
-                    Writer.WriteString(OptionTextBox13.Text)
+                    Writer.WriteString(_textEdit14.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2097,7 +2097,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068185))
-                    Writer.WriteString(CStr(GetSpinEdit54.EditValue))
+                    Writer.WriteString(CStr(_spinEdit54.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2177,7 +2177,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070459))
-                    Writer.WriteString(CStr(OptionCheckEdit8.Checked))
+                    Writer.WriteString(CStr(_checkEdit9.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2185,7 +2185,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069956))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit7, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit5, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2193,7 +2193,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069973))
-                    Writer.WriteString(OptionTextBox14.Text)
+                    Writer.WriteString(_textEdit11.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2201,7 +2201,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070260))
-                    Writer.WriteString(CStr(OptionCheckEdit9.Checked))
+                    Writer.WriteString(CStr(_checkEdit7.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2209,7 +2209,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070249))
-                    Writer.WriteString(CStr(OptionCheckEdit10.Checked))
+                    Writer.WriteString(CStr(_checkEdit8.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2233,7 +2233,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069991))
-                    Writer.WriteString(CStr(OptionCheckEdit11.Checked))
+                    Writer.WriteString(CStr(_checkEdit10.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2289,7 +2289,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069709))
-                    Writer.WriteString(CStr(OptionCheckEdit12.Checked))
+                    Writer.WriteString(CStr(_checkEdit11.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2297,7 +2297,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069783))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit8, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit6, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2305,7 +2305,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069757))
-                    Writer.WriteString(OptionTextBox15.Text)
+                    Writer.WriteString(_textEdit12.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2313,7 +2313,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066260))
-                    Writer.WriteString(OptionTextBox16.Text)
+                    Writer.WriteString(_textEdit17.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2369,7 +2369,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069521))
-                    Writer.WriteString(CStr(OptionCheckEdit13.Checked))
+                    Writer.WriteString(CStr(_checkEdit13.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2377,7 +2377,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069507))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit9, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit8, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2393,7 +2393,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068904))
-                    Writer.WriteString(CStr(OptionCheckEdit14.Checked))
+                    Writer.WriteString(CStr(_checkEdit14.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2401,7 +2401,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068445))
-                    Writer.WriteString(CStr(GetCheckEdit35.Checked))
+                    Writer.WriteString(CStr(_checkEdit35.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2409,7 +2409,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068427))
-                    Writer.WriteString(CStr(GetCheckEdit33.Checked))
+                    Writer.WriteString(CStr(_checkEdit33.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2417,7 +2417,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068449))
-                    Writer.WriteString(CStr(GetCheckEdit34.Checked))
+                    Writer.WriteString(CStr(_checkEdit34.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2425,7 +2425,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068509))
-                    Writer.WriteString(CStr(GetCheckEdit40.Checked))
+                    Writer.WriteString(CStr(_checkEdit40.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2433,7 +2433,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068489))
-                    Writer.WriteString(CStr(GetCheckEdit39.Checked))
+                    Writer.WriteString(CStr(_checkEdit39.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2441,7 +2441,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068518))
-                    Writer.WriteString(CStr(GetCheckEdit38.Checked))
+                    Writer.WriteString(CStr(_checkEdit38.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2449,7 +2449,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068562))
-                    Writer.WriteString(CStr(GetCheckEdit37.Checked))
+                    Writer.WriteString(CStr(_checkEdit37.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2457,7 +2457,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068259))
-                    Writer.WriteString(CStr(GetSpinEdit61.EditValue))
+                    Writer.WriteString(CStr(_spinEdit61.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2489,7 +2489,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068359))
-                    Writer.WriteString(OptionTextBox17.Text)
+                    Writer.WriteString(_textEdit15.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2505,7 +2505,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067977))
-                    Writer.WriteString(CStr(GetSpinEdit71.EditValue))
+                    Writer.WriteString(CStr(_spinEdit71.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3010,7 +3010,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066698))
-                    Writer.WriteString(CStr(OptionTextEdit38.EditValue))
+                    Writer.WriteString(CStr(_textEdit20.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3026,7 +3026,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066753))
-                    Writer.WriteString(CStr(OptionTextEdit39.EditValue))
+                    Writer.WriteString(CStr(_textEdit21.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3074,7 +3074,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066410))
-                    Writer.WriteString(CStr(OptionTextEdit40.EditValue))
+                    Writer.WriteString(CStr(_textEdit22.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3082,7 +3082,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066440))
-                    Writer.WriteString(CStr(OptionTextEdit41.EditValue))
+                    Writer.WriteString(CStr(_textEdit23.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3090,7 +3090,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066494))
-                    Writer.WriteString(CStr(OptionTextEdit42.EditValue))
+                    Writer.WriteString(CStr(_textEdit24.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3301,7 +3301,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066359))
-                    Writer.WriteString(CStr(OptionTextEdit44.EditValue))
+                    Writer.WriteString(CStr(_lookUpEdit9.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3317,7 +3317,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143065883))
-                    Writer.WriteString(OptionTextBox18.Text)
+                    Writer.WriteString(_textEdit18.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 

@@ -48,7 +48,7 @@ Partial Public NotInheritable Class SettingsForm2
         ' No editor is cleared first. Each block below leaves its editor as it was when the
         ' element is absent or its text will not convert, so a partial file is merged into
         ' whatever the window already shows. An absent element makes root.Element return Nothing,
-        ' and the .Value access then throws. The five lookups from here, LookUpEdit2 and Lookup1
+        ' and the .Value access then throws. The five lookups from here, _lookUpEdit2 and Lookup1
         ' report that failure in an error box. All other fields fail silently.
         Try
             ServerSearchLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144216835)).Value)
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class SettingsForm2
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
-            LookUpEdit1.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144112021)).Value)
+            _lookUpEdit1.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144112021)).Value)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            LookUpEdit2.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143058849)).Value)
+            _lookUpEdit2.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143058849)).Value)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -135,9 +135,9 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ' Any exception thrown from inside ApplyOption is also swallowed here. This load
+            ' Any exception thrown from inside RefreshPrimaryList is also swallowed here. This load
             ' cannot tell a missing element apart from a failure in that call.
-            ApplyOption(root.Element(CallerVerifier.GetString2(-1143057715)).Value.ToString)
+            RefreshPrimaryList(root.Element(CallerVerifier.GetString2(-1143057715)).Value.ToString)
         Catch ex As Exception
         End Try
         Try
@@ -160,9 +160,9 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ' As with ApplyOption, an exception raised inside ApplySecondOption ends silently in
+            ' As with RefreshPrimaryList, an exception raised inside RefreshSecondaryList ends silently in
             ' this Catch.
-            ApplySecondOption(root.Element(CallerVerifier.GetString2(-1144204765)).Value)
+            RefreshSecondaryList(root.Element(CallerVerifier.GetString2(-1144204765)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059553)).Value)
+            OptionTextEdit1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059553)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059581)).Value)
+            OptionTextEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059581)).Value)
         Catch ex As Exception
         End Try
 
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057547)).Value)
+            OptionTextEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057547)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -240,15 +240,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057618)).Value)
+            OptionTextEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057618)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057280)).Value)
+            _textEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057280)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057264)).Value)
+            OptionTextEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057264)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -261,15 +261,15 @@ Partial Public NotInheritable Class SettingsForm2
             ' is assigned. Only a missing element leaves a colour editor unchanged. "Red" loads as
             ' red, but "#FF0000" or "255, 0, 0" becomes the zero colour. This applies to every
             ' FromName assignment below.
-            GetColorEdit41.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057320)).Value)
+            _colorEdit41.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057320)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit36.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057292)).Value)
+            _colorEdit36.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057292)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit38.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057364)).Value)
+            _colorEdit38.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057364)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -289,19 +289,19 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit52.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057408)).Value)
+            _colorEdit52.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057408)).Value)
         Catch ex As Exception
         End Try
         Try
-            ColorPicker1.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056917)).Value)
+            OptionColorEdit1.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056917)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit54.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056898)).Value)
+            _colorEdit54.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056898)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit44.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056960)).Value)
+            _checkEdit44.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056960)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -317,19 +317,19 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit58.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056944)).Value)
+            _colorEdit58.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056944)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit62.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056968)).Value)
+            _colorEdit62.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056968)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit60.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057024)).Value)
+            _colorEdit60.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057024)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit45.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057041)).Value)
+            _checkEdit45.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057041)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ColorPicker2.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056284)).Value)
+            OptionColorEdit7.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056284)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -361,32 +361,32 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit46.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057028)).Value)
+            _colorEdit46.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057028)).Value)
         Catch ex As Exception
         End Try
         Try
-            ColorPicker3.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057087)).Value)
+            OptionColorEdit2.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057087)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit48.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057066)).Value)
+            _colorEdit48.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057066)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit43.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057094)).Value)
+            _checkEdit43.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057094)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057191)).Value)
+            _textEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057191)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057239)).Value)
+            OptionTextEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057239)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057224)).Value)
+            _spinEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057224)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057826)).Value)
+            OptionTextEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057826)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ColorPicker4.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056695)).Value)
+            OptionColorEdit3.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056695)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -424,15 +424,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit76.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261475)).Value)
+            _textEdit76.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261475)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit74.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261531)).Value)
+            _textEdit74.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261531)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit81.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261556)).Value)
+            _spinEdit81.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261556)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -451,7 +451,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056893)).Value)
+            OptionTextEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056893)).Value)
         Catch ex As Exception
         End Try
 
@@ -486,12 +486,12 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056498)).Value)
+            OptionTextEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056498)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056486)).Value)
+            OptionTextEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056486)).Value)
         Catch ex As Exception
         End Try
 
@@ -501,22 +501,22 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056517)).Value)
+            OptionTextEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056517)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056565)).Value)
+            OptionTextEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056565)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056572)).Value)
+            OptionTextEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056572)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056593)).Value)
+            OptionTextEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056593)).Value)
         Catch ex As Exception
         End Try
 
@@ -621,12 +621,12 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit1.Text = root.Element(CallerVerifier.GetString2(-1143055456)).Value
+            _textEdit1.Text = root.Element(CallerVerifier.GetString2(-1143055456)).Value
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit2.Text = root.Element(CallerVerifier.GetString2(-1143055474)).Value
+            _textEdit2.Text = root.Element(CallerVerifier.GetString2(-1143055474)).Value
         Catch ex As Exception
         End Try
 
@@ -636,7 +636,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit3.Text = root.Element(CallerVerifier.GetString2(-1143055541)).Value
+            _textEdit3.Text = root.Element(CallerVerifier.GetString2(-1143055541)).Value
         Catch ex As Exception
         End Try
 
@@ -736,7 +736,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit4.Text = root.Element(CallerVerifier.GetString2(-1143055223)).Value
+            _textEdit4.Text = root.Element(CallerVerifier.GetString2(-1143055223)).Value
         Catch ex As Exception
         End Try
 
@@ -745,17 +745,17 @@ Partial Public NotInheritable Class SettingsForm2
             ' A missing element still throws before the helper is called. How non-numeric text is
             ' handled is left to AppHelper.ParseIntOrDefault, unlike the Integer.Parse fields
             ' around it.
-            NumberEdit55.EditValue = AppHelper.ParseIntOrDefault(root.Element(CallerVerifier.GetString2(-1144010648)).Value)
+            OptionLookUpEdit5.EditValue = AppHelper.ParseIntOrDefault(root.Element(CallerVerifier.GetString2(-1144010648)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010628)).Value)
+            _checkEdit1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010628)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit2.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143055242)).Value)
+            _checkEdit2.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143055242)).Value)
         Catch ex As Exception
         End Try
 
@@ -765,27 +765,27 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010620)).Value)
+            OptionTextEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010620)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker5.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055269)).Value)
+            OptionColorEdit8.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055269)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker6.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055326)).Value)
+            OptionColorEdit9.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055326)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143055352)).Value)
+            OptionTextEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143055352)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit5.Text = root.Element(CallerVerifier.GetString2(-1143055338)).Value
+            _textEdit5.Text = root.Element(CallerVerifier.GetString2(-1143055338)).Value
         Catch ex As Exception
         End Try
 
@@ -795,57 +795,57 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit6.Text = root.Element(CallerVerifier.GetString2(-1143054427)).Value
+            _textEdit6.Text = root.Element(CallerVerifier.GetString2(-1143054427)).Value
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit7.Text = root.Element(CallerVerifier.GetString2(-1143054456)).Value
+            _textEdit7.Text = root.Element(CallerVerifier.GetString2(-1143054456)).Value
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit8.Text = root.Element(CallerVerifier.GetString2(-1143054488)).Value
+            _textEdit8.Text = root.Element(CallerVerifier.GetString2(-1143054488)).Value
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit3.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143054514)).Value)
+            _checkEdit3.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143054514)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit9.Text = root.Element(CallerVerifier.GetString2(-1143054512)).Value
+            _textEdit9.Text = root.Element(CallerVerifier.GetString2(-1143054512)).Value
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054532)).Value)
+            OptionTextEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054532)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054585)).Value)
+            OptionTextEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054585)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070487)).Value)
+            OptionSpinEdit1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070487)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker7.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070479)).Value)
+            OptionColorEdit4.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070479)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker8.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070504)).Value)
+            OptionColorEdit5.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070504)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker9.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070553)).Value)
+            OptionColorEdit6.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070553)).Value)
         Catch ex As Exception
         End Try
 
@@ -866,17 +866,17 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            LookUpEdit3.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070644)).Value)
+            _lookUpEdit3.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070644)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            LookUpEdit4.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070673)).Value)
+            _lookUpEdit4.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070673)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit10.Text = root.Element(CallerVerifier.GetString2(-1143070209)).Value
+            _textEdit10.Text = root.Element(CallerVerifier.GetString2(-1143070209)).Value
         Catch ex As Exception
         End Try
 
@@ -891,42 +891,42 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070286)).Value)
+            OptionTextEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070286)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070311)).Value)
+            OptionTextEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070311)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070361)).Value)
+            OptionSpinEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070361)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker10.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070397)).Value)
+            OptionColorEdit10.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070397)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker11.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070380)).Value)
+            OptionColorEdit11.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070380)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker12.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070403)).Value)
+            OptionColorEdit12.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070403)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit9.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070459)).Value)
+            _checkEdit9.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070459)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit11.Text = root.Element(CallerVerifier.GetString2(-1143069973)).Value
+            _textEdit11.Text = root.Element(CallerVerifier.GetString2(-1143069973)).Value
         Catch ex As Exception
         End Try
 
@@ -936,18 +936,18 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            CheckEdit10.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069991)).Value)
+            _checkEdit10.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069991)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            NumberEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070042)).Value)
+            OptionTextEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070042)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070032)).Value)
+            OptionTextEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070032)).Value)
         Catch ex As Exception
         End Try
 
@@ -957,37 +957,37 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070108)).Value)
+            OptionTextEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070108)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070131)).Value)
+            OptionTextEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070131)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070123)).Value)
+            OptionSpinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070123)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker13.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070157)).Value)
+            OptionColorEdit13.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070157)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker14.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070202)).Value)
+            OptionColorEdit14.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070202)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker15.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069719)).Value)
+            OptionColorEdit15.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069719)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit11.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069709)).Value)
+            _checkEdit11.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069709)).Value)
         Catch ex As Exception
         End Try
 
@@ -999,17 +999,17 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            LookUpEdit6.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069783)).Value)
+            _lookUpEdit6.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069783)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069776)).Value)
+            OptionTextEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069776)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069797)).Value)
+            OptionTextEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069797)).Value)
         Catch ex As Exception
         End Try
 
@@ -1019,27 +1019,27 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069834)).Value)
+            OptionTextEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069834)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070671)).Value)
+            OptionTextEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070671)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070716)).Value)
+            OptionTextEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070716)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit12.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069882)).Value)
+            _checkEdit12.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069882)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            LookUpEdit7.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144342837)).Value)
+            _lookUpEdit7.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144342837)).Value)
         Catch ex As Exception
         End Try
 
@@ -1049,38 +1049,38 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069910)).Value)
+            OptionTextEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069910)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069889)).Value)
+            OptionTextEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069889)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069949)).Value)
+            OptionSpinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069949)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker16.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069931)).Value)
+            OptionColorEdit16.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069931)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker17.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069442)).Value)
+            OptionColorEdit17.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069442)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            ColorPicker18.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069497)).Value)
+            OptionColorEdit18.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069497)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit13.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069521)).Value)
+            _checkEdit13.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069521)).Value)
         Catch ex As Exception
         End Try
 
@@ -1095,72 +1095,72 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069542)).Value)
+            _spinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069542)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069590)).Value)
+            _spinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069590)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069569)).Value)
+            _spinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069569)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069629)).Value)
+            OptionSpinEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069629)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit37.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069609)).Value)
+            OptionSpinEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069609)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit09.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069659)).Value)
+            _spinEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069659)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit08.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069685)).Value)
+            _spinEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069685)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit07.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069672)).Value)
+            _spinEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069672)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit06.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069202)).Value)
+            _spinEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069202)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit05.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069188)).Value)
+            _spinEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069188)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit04.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069245)).Value)
+            _spinEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069245)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit03.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069231)).Value)
+            _spinEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069231)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit02.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069280)).Value)
+            _spinEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069280)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit38.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069259)).Value)
+            OptionSpinEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069259)).Value)
         Catch ex As Exception
         End Try
 
@@ -1175,7 +1175,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069316)).Value)
+            _spinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069316)).Value)
         Catch ex As Exception
         End Try
 
@@ -1205,81 +1205,81 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068931)).Value)
+            _spinEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068931)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068989)).Value)
+            _spinEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068989)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068970)).Value)
+            _spinEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068970)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068993)).Value)
+            _spinEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068993)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069044)).Value)
+            _spinEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069044)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069040)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            GetSpinEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069084)).Value)
+            _spinEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069040)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069068)).Value)
+            _spinEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069084)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069094)).Value)
+            _spinEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069068)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit39.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069144)).Value)
+            _spinEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069094)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069123)).Value)
+            OptionSpinEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069144)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit40.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069181)).Value)
+            _spinEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069123)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069168)).Value)
+            OptionSpinEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069181)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068698)).Value)
+            _spinEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069168)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit41.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068722)).Value)
+            _spinEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068698)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068713)).Value)
+            OptionSpinEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068722)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _spinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068713)).Value)
         Catch ex As Exception
         End Try
 
@@ -1306,84 +1306,84 @@ Partial Public NotInheritable Class SettingsForm2
 
 
         Try
-            CheckEdit14.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068904)).Value)
+            _checkEdit14.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068904)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            GetCheckEdit35.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068445)).Value)
+            _checkEdit35.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068445)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit33.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068427)).Value)
+            _checkEdit33.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068427)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit34.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068449)).Value)
+            _checkEdit34.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068449)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit40.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068509)).Value)
+            _checkEdit40.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068509)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit39.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068489)).Value)
+            _checkEdit39.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068489)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit38.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068518)).Value)
+            _checkEdit38.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068518)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit37.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068562)).Value)
+            _checkEdit37.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068562)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            GetCheckEdit41.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144517526)).Value)
+            _checkEdit41.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144517526)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit42.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068558)).Value)
+            OptionSpinEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068558)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit45.Text = root.Element(CallerVerifier.GetString2(-1143068584)).Value
+            _textEdit45.Text = root.Element(CallerVerifier.GetString2(-1143068584)).Value
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit48.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068616)).Value)
+            _textEdit48.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068616)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit46.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068657)).Value)
+            _textEdit46.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068657)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetLookUpEdit51.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143068642)).Value)
+            lookUpEdit51.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143068642)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit54.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068185)).Value)
+            _spinEdit54.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068185)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068222)).Value)
+            OptionSpinEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068222)).Value)
         Catch ex As Exception
         End Try
 
@@ -1398,12 +1398,12 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit61.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068259)).Value)
+            _spinEdit61.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068259)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit44.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068318)).Value)
+            OptionSpinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068318)).Value)
         Catch ex As Exception
         End Try
 
@@ -1428,7 +1428,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit67.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1142061376)).Value)
+            _spinEdit67.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1142061376)).Value)
         Catch ex As Exception
         End Try
 
@@ -1438,7 +1438,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetTextEdit70.Text = root.Element(CallerVerifier.GetString2(-1143068122)).Value
+            _textEdit70.Text = root.Element(CallerVerifier.GetString2(-1143068122)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1462,7 +1462,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit71.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067977)).Value)
+            _spinEdit71.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067977)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1478,15 +1478,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit45.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068067)).Value)
+            OptionSpinEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068067)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit46.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302082)).Value)
+            OptionTextEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302082)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit47.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302130)).Value)
+            OptionTextEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302130)).Value)
         Catch ex As Exception
         End Try
 
@@ -1503,7 +1503,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ColorPicker19.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144302182)).Value)
+            OptionColorEdit19.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144302182)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1519,7 +1519,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit48.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302249)).Value)
+            OptionSpinEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302249)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1591,11 +1591,11 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit49.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067718)).Value)
+            OptionTextEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067718)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit50.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067724)).Value)
+            OptionTextEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067724)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1631,7 +1631,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ColorPicker20.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143067403)).Value)
+            OptionColorEdit20.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143067403)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1683,7 +1683,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit51.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067271)).Value)
+            OptionSpinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067271)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1719,7 +1719,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit52.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067037)).Value)
+            OptionTextEdit37.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067037)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1789,15 +1789,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit22.EditValue = root.Element(CallerVerifier.GetString2(-1143066410)).Value
+            _textEdit22.EditValue = root.Element(CallerVerifier.GetString2(-1143066410)).Value
         Catch ex As Exception
         End Try
         Try
-            TextEdit23.EditValue = root.Element(CallerVerifier.GetString2(-1143066440)).Value
+            _textEdit23.EditValue = root.Element(CallerVerifier.GetString2(-1143066440)).Value
         Catch ex As Exception
         End Try
         Try
-            TextEdit24.EditValue = root.Element(CallerVerifier.GetString2(-1143066494)).Value
+            _textEdit24.EditValue = root.Element(CallerVerifier.GetString2(-1143066494)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1863,7 +1863,7 @@ Partial Public NotInheritable Class SettingsForm2
             Try
                 ' Everything from here to ProviderTextEdit sits inside the outer Try. These fields
                 ' load only when Spin9 did.
-                NumberEdit53.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
+                OptionTextEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1871,7 +1871,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                NumberEdit54.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010515)).Value)
+                OptionSpinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010515)).Value)
             Catch ex As Exception
             End Try
             Try
