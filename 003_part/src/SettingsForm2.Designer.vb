@@ -123,98 +123,6 @@ Partial NotInheritable Class SettingsForm2
         Me._checkEdit7 = New DevExpress.XtraEditors.CheckEdit()
         Me._checkEdit8 = New DevExpress.XtraEditors.CheckEdit()
         Me._lookUpEdit9 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.ItemsGrid.ViewCollection.Add(Me.ItemsGridView)
-        If Me.ItemsGrid.MainView Is Nothing Then Me.ItemsGrid.MainView = Me.ItemsGridView
-        Me.HistoryGrid.ViewCollection.Add(Me.HistoryGridView)
-        If Me.HistoryGrid.MainView Is Nothing Then Me.HistoryGrid.MainView = Me.HistoryGridView
-        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
-        layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.AutoScroll = True
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.NameTextBox, Me.TitleTextBox2, Me.ItemsGrid, Me.CountSpinEdit, Me.EnabledCheckEdit, Me.HistoryGrid,
-            Me.LimitSpinEdit, Me.UserTextBox, Me.ThemeLookUp, Me.ServerSearchLookUp, Me.ProfileLookUp, Me.SearchTextBox,
-            Me.FilterTextBox, Me.SortLookUp, Me.ReportTextBox, Me.ImportTextBox, Me.NoteTextBox, Me.TimeoutSpinEdit,
-            Me.RetrySpinEdit, Me.VisibleCheckEdit, Me.ColorTextBox, Me.FontLookUp, Me.SizeLookUp, Me.StyleLookUp,
-            Me.ShowHintCheckEdit, Me.RegionLookUp, Me.NameTextEdit, Me.ActiveCheckEdit, Me.CodeTextEdit, Me.QuantitySpinEdit,
-            Me.DescriptionTextEdit, Me.SupplierTextEdit, Me.UnitTextEdit, Me.NoteTextEdit, Me.StockSpinEdit, Me.ColorTextEdit,
-            Me.WeightSpinEdit, Me.SizeTextEdit, Me.LengthSpinEdit, Me.HeightSpinEdit, Me.ModelTextEdit, Me.RefreshButton,
-            Me.CommentTextEdit, Me.ProviderTextEdit, Me.StatusLookUp, Me.LocationTextEdit, Me.TagTextEdit, Me.BatchTextEdit,
-            Me.TitleTextBox, Me.SubtitleTextBox, Me.PrimaryColorPicker, Me.AccentColorPicker, Me.EnableCheckBox, Me.WidthSpinner,
-            Me.HeaderColorPicker, Me.FooterColorPicker, Me.BorderColorPicker, Me.ShowBorderCheckBox, Me.UrlTextBox, Me.PortTextBox,
-            Me.UseSslCheckBox, Me.TimeoutTextBox, Me.ShadowColorPicker, Me.GlowColorPicker, Me.OutlineColorPicker, Me.ShowShadowCheckBox,
-            Me.ShadowOffsetSpinner, Me.LabelTextBox, Me.ValueTextBox, Me.TooltipTextBox, Me.HintTextBox, Me.ThemeComboBox,
-            Me.MaxLengthTextBox, Me.LocaleTextBox, Me.MinValueTextBox, Me.RetryCountSpinner, Me.RetryDelayTextBox, Me._lookUpEdit5,
-            Me._lookUpEdit8, Me._textEdit12, Me._textEdit13, Me._textEdit14, Me._textEdit15, Me._textEdit16,
-            Me._textEdit17, Me._textEdit18, Me._textEdit19, Me._textEdit20, Me._textEdit21, Me._checkEdit4,
-            Me._checkEdit5, Me._checkEdit6, Me._checkEdit7, Me._checkEdit8, Me._lookUpEdit9})
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.OptionTextEdit1, Me.GetTwentyFirstTextEdit, Me.OptionTextEdit2, Me._lookUpEdit7, Me._lookUpEdit1, Me._lookUpEdit2,
-            Me.GetLookUpEdit78, Me.GetLookUpEdit80, Me.GetLookUpEdit82, Me.GetSecondCheckEdit, Me._checkEdit12, Me.GetTextEdit6,
-            Me.GetTextEdit12, Me.OptionTextEdit3, Me.GetTextEdit8, Me.OptionTextEdit4, Me.lookUpEdit51, Me.GetLookUpEdit3,
-            Me.GetFirstLookUpEdit, Me._lookUpEdit4, Me._colorEdit52, Me.OptionColorEdit1, Me._colorEdit54, Me._checkEdit44,
-            Me.GetTextEdit18, Me.GetTextEdit16, Me.GetSpinEdit142, Me._colorEdit58, Me._colorEdit62, Me._colorEdit60,
-            Me._checkEdit45, Me._textEdit25, Me.OptionTextEdit5, Me._spinEdit21, Me._colorEdit46, Me.OptionColorEdit2,
-            Me._colorEdit48, Me._checkEdit43, Me._textEdit33, Me.OptionTextEdit6, Me.GetSpinEdit292, Me._colorEdit41,
-            Me._colorEdit36, Me._colorEdit38, Me.GetCheckEdit402, Me.GetFirstTextEdit, Me.OptionTextEdit7, Me.GetColorEdit65,
-            Me.GetColorEdit69, Me.OptionColorEdit3, Me.GetCheckEdit64, Me._textEdit76, Me._textEdit74, Me._spinEdit81,
-            Me.GetColorEdit78, Me.GetCheckEdit80, Me.OptionTextEdit9, Me.OptionTextEdit10, Me.OptionSpinEdit1, Me.OptionColorEdit4,
-            Me.OptionColorEdit5, Me.OptionColorEdit6, Me.OptionTextEdit11, Me.GetFifthTextEdit, Me.GetFourthTextEdit, Me.GetThirdTextEdit,
-            Me.GetSecondTextEdit, Me.GetTwelfthTextEdit, Me.GetEleventhTextEdit, Me.OptionTextEdit12, Me.OptionTextEdit13, Me.GetEighthTextEdit,
-            Me.OptionTextEdit14, Me.OptionTextEdit15, Me.OptionTextEdit16, Me.OptionTextEdit17, Me.OptionTextEdit18, Me.GetFourteenthTextEdit,
-            Me.GetThirteenthTextEdit, Me.OptionTextEdit19, Me.OptionTextEdit20, Me.OptionTextEdit21, Me._checkEdit41, Me.OptionTextEdit22,
-            Me.OptionTextEdit23, Me._spinEdit14, Me._spinEdit13, Me._spinEdit12, Me.OptionSpinEdit2, Me.OptionSpinEdit3,
-            Me._spinEdit9, Me._spinEdit8, Me._spinEdit7, Me._spinEdit6, Me._spinEdit5, Me._spinEdit4,
-            Me._spinEdit3, Me._spinEdit2, Me.OptionSpinEdit4, Me.GetSpin11, Me.GetSpin10, Me._spinEdit16,
-            Me.GetSpin9, Me.GetSpin8, Me.GetSpin7, Me.GetSpin6, Me.OptionSpinEdit5, Me.GetSpin4,
-            Me.GetSpin3, Me._spinEdit32, Me._spinEdit31, Me._spinEdit30, Me._spinEdit29, Me._spinEdit28,
-            Me._spinEdit27, Me._spinEdit26, Me._spinEdit25, Me._spinEdit24, Me.OptionSpinEdit6, Me._spinEdit22,
-            Me.OptionSpinEdit7, Me._spinEdit20, Me._spinEdit19, Me.OptionSpinEdit8, Me._spinEdit17, Me.OptionSpinEdit9,
-            Me._spinEdit67, Me.GetSpin2, Me.GetNineteenthTextEdit, Me.GetEighteenthTextEdit, Me.GetFirstSpinEdit, Me.GetFirstColorEdit,
-            Me.OptionColorEdit7, Me.GetSecondColorEdit, Me.GetFirstCheckEdit, Me.GetSecondLookUpEdit, Me.GetThirdLookUpEdit, Me.GetFifthLookUpEdit,
-            Me.GetFourthLookUpEdit, Me.GetSixthLookUpEdit, Me.LookUpGetter30, Me.GetTwentySecondTextEdit, Me._textEdit8, Me.TextBoxGetter34,
-            Me.GetTwentyThirdTextEdit, Me.TextBoxGetter26, Me.TextBoxGetter22, Me.TextBoxGetter18, Me.TextBoxGetter14, Me.TextBoxGetter10,
-            Me.TextBoxGetter6, Me.TextBoxGetter2, Me.TextBoxGetter104, Me.GetText13, Me.GetText12, Me._textEdit10,
-            Me.GetText10, Me.GetText9, Me.GetText8, Me.GetText7, Me.GetText6, Me._textEdit3,
-            Me.TextBoxGetter98, Me.TextBoxGetter92, Me.TextBoxGetter86, Me.TextBoxGetter80, Me.TextBoxGetter74, Me.TextBoxGetter68,
-            Me.TextBoxGetter62, Me.TextBoxGetter56, Me.TextBoxGetter50, Me.TextBoxGetter44, Me.TextBoxGetter116, Me.TextBoxGetter110,
-            Me._textEdit45, Me.TextBoxGetter122, Me.TextBoxGetter128, Me._textEdit1, Me._textEdit2, Me._textEdit7,
-            Me._textEdit9, Me.GetText11, Me._textEdit70, Me._textEdit4, Me.OptionLookUpEdit5, Me.OptionTextEdit24,
-            Me._checkEdit1, Me.Text17, Me._checkEdit2, Me.OptionColorEdit8, Me.OptionColorEdit9, Me._textEdit5,
-            Me._textEdit6, Me._checkEdit3, Me.GetCheckEdit57, Me._lookUpEdit3, Me.GetCheckEdit56, Me.OptionTextEdit25,
-            Me.OptionTextEdit26, Me._textEdit48, Me._textEdit46, Me._spinEdit54, Me.OptionSpinEdit10, Me.OptionTextEdit27,
-            Me.OptionTextEdit28, Me.OptionSpinEdit11, Me.OptionColorEdit10, Me.OptionColorEdit11, Me.OptionColorEdit12, Me._checkEdit9,
-            Me._textEdit11, Me.OptionTextEdit29, Me.OptionTextEdit30, Me._checkEdit10, Me.OptionTextEdit31, Me.OptionTextEdit32,
-            Me.OptionSpinEdit12, Me.OptionColorEdit13, Me.OptionColorEdit14, Me.OptionColorEdit15, Me._checkEdit11, Me._lookUpEdit6,
-            Me.OptionTextEdit33, Me.OptionTextEdit34, Me.OptionSpinEdit13, Me.OptionColorEdit16, Me.OptionColorEdit17, Me.OptionColorEdit18,
-            Me._checkEdit13, Me.GetCheckEdit66, Me._checkEdit14, Me._checkEdit35, Me._checkEdit33, Me._checkEdit34,
-            Me._checkEdit40, Me._checkEdit39, Me._checkEdit38, Me._checkEdit37, Me._spinEdit61, Me.OptionSpinEdit14,
-            Me.GetSpin12, Me.GetSpin13, Me.GetCheckEdit65, Me._spinEdit71, Me.OptionTextEdit35, Me.OptionTextEdit36,
-            Me.OptionColorEdit19, Me.OptionSpinEdit15, Me.Color18, Me.Color17, Me.Color16, Me.Color15,
-            Me.Color3, Me.Color14, Me.OptionColorEdit20, Me.Color12, Me.Color11, Me.Color10,
-            Me.Color2, Me.Color9, Me.Color8, Me.Color7, Me.Color6, Me.Color5,
-            Me.Color1, Me.Color4, Me.Spin6, Me.OptionSpinEdit16, Me.Spin4, Me.Spin3,
-            Me.Spin1, Me.Spin2, Me.OptionTextEdit37, Me.Text9, Me.Text8, Me.Text15,
-            Me.Text14, Me.Text13, Me.Text12, Me.Text10, Me.GetText16, Me.GetText15,
-            Me.GetText14, Me.Text6, Me.Text5, Me._textEdit22, Me._textEdit23, Me._textEdit24,
-            Me.Text1, Me.Text16, Me.Combo1, Me.Spin7, Me.Check1, Me.Spin8,
-            Me.Check3, Me.Check2, Me.Check4, Me.Lookup1, Me.Lookup2, Me.Spin9,
-            Me.OptionTextEdit43, Me.GetText1, Me.OptionSpinEdit17, Me.GetColor1, Me.GetColor3, Me.GetColor2,
-            Me.GetCheck1, Me.GetText17, Me.GetLookUp3, Me.GetLookUp2, Me.GetLookUp1, Me.CompareThemeLookUp,
-            Me.ExtraLookUpEdit, Me.FifteenthPathTextEdit, Me.FirstPathTextEdit, Me.FirstStatusLookUp, Me.FourthPathTextEdit, Me.GetFirstLabel,
-            Me._labelControl79, Me._labelControl81, Me.GetSecondLabel, Me.ModeLookUpEdit, Me.SecondPathTextEdit, Me.SecondStatusLookUp,
-            Me.StyleEdit1, Me.StyleEdit2, Me.TenthPathTextEdit, Me.ThirteenthPathTextEdit, Me.TypeLookUpEdit})
-        Me.Controls.Add(layout)
-        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
-        Me.BarManager1.DockControls.Add(Me.TopDock)
-        Me.Controls.Add(Me.TopDock)
-        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.BarManager1.DockControls.Add(Me.BottomDock)
-        Me.Controls.Add(Me.BottomDock)
-        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
-        Me.BarManager1.DockControls.Add(Me.LeftDock)
-        Me.Controls.Add(Me.LeftDock)
-        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
-        Me.BarManager1.DockControls.Add(Me.RightDock)
-        Me.Controls.Add(Me.RightDock)
-        Me.ClientSize = New System.Drawing.Size(800, 600)
         Me.OptionTextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.GetTwentyFirstTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.OptionTextEdit2 = New DevExpress.XtraEditors.TextEdit()
@@ -544,6 +452,98 @@ Partial NotInheritable Class SettingsForm2
         Me.TenthPathTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ThirteenthPathTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.TypeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ItemsGrid.ViewCollection.Add(Me.ItemsGridView)
+        If Me.ItemsGrid.MainView Is Nothing Then Me.ItemsGrid.MainView = Me.ItemsGridView
+        Me.HistoryGrid.ViewCollection.Add(Me.HistoryGridView)
+        If Me.HistoryGrid.MainView Is Nothing Then Me.HistoryGrid.MainView = Me.HistoryGridView
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.NameTextBox, Me.TitleTextBox2, Me.ItemsGrid, Me.CountSpinEdit, Me.EnabledCheckEdit, Me.HistoryGrid,
+            Me.LimitSpinEdit, Me.UserTextBox, Me.ThemeLookUp, Me.ServerSearchLookUp, Me.ProfileLookUp, Me.SearchTextBox,
+            Me.FilterTextBox, Me.SortLookUp, Me.ReportTextBox, Me.ImportTextBox, Me.NoteTextBox, Me.TimeoutSpinEdit,
+            Me.RetrySpinEdit, Me.VisibleCheckEdit, Me.ColorTextBox, Me.FontLookUp, Me.SizeLookUp, Me.StyleLookUp,
+            Me.ShowHintCheckEdit, Me.RegionLookUp, Me.NameTextEdit, Me.ActiveCheckEdit, Me.CodeTextEdit, Me.QuantitySpinEdit,
+            Me.DescriptionTextEdit, Me.SupplierTextEdit, Me.UnitTextEdit, Me.NoteTextEdit, Me.StockSpinEdit, Me.ColorTextEdit,
+            Me.WeightSpinEdit, Me.SizeTextEdit, Me.LengthSpinEdit, Me.HeightSpinEdit, Me.ModelTextEdit, Me.RefreshButton,
+            Me.CommentTextEdit, Me.ProviderTextEdit, Me.StatusLookUp, Me.LocationTextEdit, Me.TagTextEdit, Me.BatchTextEdit,
+            Me.TitleTextBox, Me.SubtitleTextBox, Me.PrimaryColorPicker, Me.AccentColorPicker, Me.EnableCheckBox, Me.WidthSpinner,
+            Me.HeaderColorPicker, Me.FooterColorPicker, Me.BorderColorPicker, Me.ShowBorderCheckBox, Me.UrlTextBox, Me.PortTextBox,
+            Me.UseSslCheckBox, Me.TimeoutTextBox, Me.ShadowColorPicker, Me.GlowColorPicker, Me.OutlineColorPicker, Me.ShowShadowCheckBox,
+            Me.ShadowOffsetSpinner, Me.LabelTextBox, Me.ValueTextBox, Me.TooltipTextBox, Me.HintTextBox, Me.ThemeComboBox,
+            Me.MaxLengthTextBox, Me.LocaleTextBox, Me.MinValueTextBox, Me.RetryCountSpinner, Me.RetryDelayTextBox, Me._lookUpEdit5,
+            Me._lookUpEdit8, Me._textEdit12, Me._textEdit13, Me._textEdit14, Me._textEdit15, Me._textEdit16,
+            Me._textEdit17, Me._textEdit18, Me._textEdit19, Me._textEdit20, Me._textEdit21, Me._checkEdit4,
+            Me._checkEdit5, Me._checkEdit6, Me._checkEdit7, Me._checkEdit8, Me._lookUpEdit9})
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.OptionTextEdit1, Me.GetTwentyFirstTextEdit, Me.OptionTextEdit2, Me._lookUpEdit7, Me._lookUpEdit1, Me._lookUpEdit2,
+            Me.GetLookUpEdit78, Me.GetLookUpEdit80, Me.GetLookUpEdit82, Me.GetSecondCheckEdit, Me._checkEdit12, Me.GetTextEdit6,
+            Me.GetTextEdit12, Me.OptionTextEdit3, Me.GetTextEdit8, Me.OptionTextEdit4, Me.lookUpEdit51, Me.GetLookUpEdit3,
+            Me.GetFirstLookUpEdit, Me._lookUpEdit4, Me._colorEdit52, Me.OptionColorEdit1, Me._colorEdit54, Me._checkEdit44,
+            Me.GetTextEdit18, Me.GetTextEdit16, Me.GetSpinEdit142, Me._colorEdit58, Me._colorEdit62, Me._colorEdit60,
+            Me._checkEdit45, Me._textEdit25, Me.OptionTextEdit5, Me._spinEdit21, Me._colorEdit46, Me.OptionColorEdit2,
+            Me._colorEdit48, Me._checkEdit43, Me._textEdit33, Me.OptionTextEdit6, Me.GetSpinEdit292, Me._colorEdit41,
+            Me._colorEdit36, Me._colorEdit38, Me.GetCheckEdit402, Me.GetFirstTextEdit, Me.OptionTextEdit7, Me.GetColorEdit65,
+            Me.GetColorEdit69, Me.OptionColorEdit3, Me.GetCheckEdit64, Me._textEdit76, Me._textEdit74, Me._spinEdit81,
+            Me.GetColorEdit78, Me.GetCheckEdit80, Me.OptionTextEdit9, Me.OptionTextEdit10, Me.OptionSpinEdit1, Me.OptionColorEdit4,
+            Me.OptionColorEdit5, Me.OptionColorEdit6, Me.OptionTextEdit11, Me.GetFifthTextEdit, Me.GetFourthTextEdit, Me.GetThirdTextEdit,
+            Me.GetSecondTextEdit, Me.GetTwelfthTextEdit, Me.GetEleventhTextEdit, Me.OptionTextEdit12, Me.OptionTextEdit13, Me.GetEighthTextEdit,
+            Me.OptionTextEdit14, Me.OptionTextEdit15, Me.OptionTextEdit16, Me.OptionTextEdit17, Me.OptionTextEdit18, Me.GetFourteenthTextEdit,
+            Me.GetThirteenthTextEdit, Me.OptionTextEdit19, Me.OptionTextEdit20, Me.OptionTextEdit21, Me._checkEdit41, Me.OptionTextEdit22,
+            Me.OptionTextEdit23, Me._spinEdit14, Me._spinEdit13, Me._spinEdit12, Me.OptionSpinEdit2, Me.OptionSpinEdit3,
+            Me._spinEdit9, Me._spinEdit8, Me._spinEdit7, Me._spinEdit6, Me._spinEdit5, Me._spinEdit4,
+            Me._spinEdit3, Me._spinEdit2, Me.OptionSpinEdit4, Me.GetSpin11, Me.GetSpin10, Me._spinEdit16,
+            Me.GetSpin9, Me.GetSpin8, Me.GetSpin7, Me.GetSpin6, Me.OptionSpinEdit5, Me.GetSpin4,
+            Me.GetSpin3, Me._spinEdit32, Me._spinEdit31, Me._spinEdit30, Me._spinEdit29, Me._spinEdit28,
+            Me._spinEdit27, Me._spinEdit26, Me._spinEdit25, Me._spinEdit24, Me.OptionSpinEdit6, Me._spinEdit22,
+            Me.OptionSpinEdit7, Me._spinEdit20, Me._spinEdit19, Me.OptionSpinEdit8, Me._spinEdit17, Me.OptionSpinEdit9,
+            Me._spinEdit67, Me.GetSpin2, Me.GetNineteenthTextEdit, Me.GetEighteenthTextEdit, Me.GetFirstSpinEdit, Me.GetFirstColorEdit,
+            Me.OptionColorEdit7, Me.GetSecondColorEdit, Me.GetFirstCheckEdit, Me.GetSecondLookUpEdit, Me.GetThirdLookUpEdit, Me.GetFifthLookUpEdit,
+            Me.GetFourthLookUpEdit, Me.GetSixthLookUpEdit, Me.LookUpGetter30, Me.GetTwentySecondTextEdit, Me._textEdit8, Me.TextBoxGetter34,
+            Me.GetTwentyThirdTextEdit, Me.TextBoxGetter26, Me.TextBoxGetter22, Me.TextBoxGetter18, Me.TextBoxGetter14, Me.TextBoxGetter10,
+            Me.TextBoxGetter6, Me.TextBoxGetter2, Me.TextBoxGetter104, Me.GetText13, Me.GetText12, Me._textEdit10,
+            Me.GetText10, Me.GetText9, Me.GetText8, Me.GetText7, Me.GetText6, Me._textEdit3,
+            Me.TextBoxGetter98, Me.TextBoxGetter92, Me.TextBoxGetter86, Me.TextBoxGetter80, Me.TextBoxGetter74, Me.TextBoxGetter68,
+            Me.TextBoxGetter62, Me.TextBoxGetter56, Me.TextBoxGetter50, Me.TextBoxGetter44, Me.TextBoxGetter116, Me.TextBoxGetter110,
+            Me._textEdit45, Me.TextBoxGetter122, Me.TextBoxGetter128, Me._textEdit1, Me._textEdit2, Me._textEdit7,
+            Me._textEdit9, Me.GetText11, Me._textEdit70, Me._textEdit4, Me.OptionLookUpEdit5, Me.OptionTextEdit24,
+            Me._checkEdit1, Me.Text17, Me._checkEdit2, Me.OptionColorEdit8, Me.OptionColorEdit9, Me._textEdit5,
+            Me._textEdit6, Me._checkEdit3, Me.GetCheckEdit57, Me._lookUpEdit3, Me.GetCheckEdit56, Me.OptionTextEdit25,
+            Me.OptionTextEdit26, Me._textEdit48, Me._textEdit46, Me._spinEdit54, Me.OptionSpinEdit10, Me.OptionTextEdit27,
+            Me.OptionTextEdit28, Me.OptionSpinEdit11, Me.OptionColorEdit10, Me.OptionColorEdit11, Me.OptionColorEdit12, Me._checkEdit9,
+            Me._textEdit11, Me.OptionTextEdit29, Me.OptionTextEdit30, Me._checkEdit10, Me.OptionTextEdit31, Me.OptionTextEdit32,
+            Me.OptionSpinEdit12, Me.OptionColorEdit13, Me.OptionColorEdit14, Me.OptionColorEdit15, Me._checkEdit11, Me._lookUpEdit6,
+            Me.OptionTextEdit33, Me.OptionTextEdit34, Me.OptionSpinEdit13, Me.OptionColorEdit16, Me.OptionColorEdit17, Me.OptionColorEdit18,
+            Me._checkEdit13, Me.GetCheckEdit66, Me._checkEdit14, Me._checkEdit35, Me._checkEdit33, Me._checkEdit34,
+            Me._checkEdit40, Me._checkEdit39, Me._checkEdit38, Me._checkEdit37, Me._spinEdit61, Me.OptionSpinEdit14,
+            Me.GetSpin12, Me.GetSpin13, Me.GetCheckEdit65, Me._spinEdit71, Me.OptionTextEdit35, Me.OptionTextEdit36,
+            Me.OptionColorEdit19, Me.OptionSpinEdit15, Me.Color18, Me.Color17, Me.Color16, Me.Color15,
+            Me.Color3, Me.Color14, Me.OptionColorEdit20, Me.Color12, Me.Color11, Me.Color10,
+            Me.Color2, Me.Color9, Me.Color8, Me.Color7, Me.Color6, Me.Color5,
+            Me.Color1, Me.Color4, Me.Spin6, Me.OptionSpinEdit16, Me.Spin4, Me.Spin3,
+            Me.Spin1, Me.Spin2, Me.OptionTextEdit37, Me.Text9, Me.Text8, Me.Text15,
+            Me.Text14, Me.Text13, Me.Text12, Me.Text10, Me.GetText16, Me.GetText15,
+            Me.GetText14, Me.Text6, Me.Text5, Me._textEdit22, Me._textEdit23, Me._textEdit24,
+            Me.Text1, Me.Text16, Me.Combo1, Me.Spin7, Me.Check1, Me.Spin8,
+            Me.Check3, Me.Check2, Me.Check4, Me.Lookup1, Me.Lookup2, Me.Spin9,
+            Me.OptionTextEdit43, Me.GetText1, Me.OptionSpinEdit17, Me.GetColor1, Me.GetColor3, Me.GetColor2,
+            Me.GetCheck1, Me.GetText17, Me.GetLookUp3, Me.GetLookUp2, Me.GetLookUp1, Me.CompareThemeLookUp,
+            Me.ExtraLookUpEdit, Me.FifteenthPathTextEdit, Me.FirstPathTextEdit, Me.FirstStatusLookUp, Me.FourthPathTextEdit, Me.GetFirstLabel,
+            Me._labelControl79, Me._labelControl81, Me.GetSecondLabel, Me.ModeLookUpEdit, Me.SecondPathTextEdit, Me.SecondStatusLookUp,
+            Me.StyleEdit1, Me.StyleEdit2, Me.TenthPathTextEdit, Me.ThirteenthPathTextEdit, Me.TypeLookUpEdit})
+        Me.Controls.Add(layout)
+        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BarManager1.DockControls.Add(Me.TopDock)
+        Me.Controls.Add(Me.TopDock)
+        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BarManager1.DockControls.Add(Me.BottomDock)
+        Me.Controls.Add(Me.BottomDock)
+        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me.BarManager1.DockControls.Add(Me.LeftDock)
+        Me.Controls.Add(Me.LeftDock)
+        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BarManager1.DockControls.Add(Me.RightDock)
+        Me.Controls.Add(Me.RightDock)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
         ' The export, reload and close handlers have no Handles clause: the bar items call them.
         Me.MainBar = New DevExpress.XtraBars.Bar()
         Me.SaveButtonItem = New DevExpress.XtraBars.BarButtonItem()

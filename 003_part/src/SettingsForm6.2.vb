@@ -35,20 +35,20 @@ Partial Public NotInheritable Class SettingsForm6
             SortLookup.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
             GridHelper.BindLookUpFromFile(SortLookup, CStr(SortLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
 
-            GetLookUpEdit1.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit1, CStr(GetLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
+            _lookUpEdit1.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
+            GridHelper.BindLookUpFromFile(_lookUpEdit1, CStr(_lookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
 
-            GetLookUpEdit2.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144164754)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431475)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431466)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1142430981)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431026)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit2, CStr(GetLookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            _lookUpEdit2.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144164754)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431475)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431466)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1142430981)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431026)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(_lookUpEdit2, CStr(_lookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetLookUpEdit4.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit4, CStr(GetLookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit4.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit4, CStr(_lookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            GetLookUpEdit3.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit3, CStr(GetLookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit3.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit3, CStr(_lookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            GetSearchLookUpEdit1.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUpEdit1, GetSearchLookUpEdit1.Properties.View, CStr(GetSearchLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            _searchLookUpEdit1.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(_searchLookUpEdit1, _searchLookUpEdit1.Properties.View, CStr(_searchLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
 
             GetLookUp2.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             GridHelper.BindLookUpFromFile(GetLookUp2, CStr(GetLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
@@ -74,14 +74,14 @@ Partial Public NotInheritable Class SettingsForm6
             LookupChoice02.Tag = CallerVerifier.GetString2(-1144244239) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143998369), CallerVerifier.GetString2(-1144244396), True) & CallerVerifier.GetString2(-1144244421)
             GridHelper.BindLookUpFromFile(LookupChoice02, CStr(LookupChoice02.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099950), CallerVerifier.GetString2(-1144242420), False, 12)
 
-            LoadStoredValues()
+            LoadSettings()
 
             PopulateSkinNames()
 
             FillBarItemCaptions()
 
         Catch ex As Exception
-            ' One failure here skips every later binding, LoadStoredValues, the skin list and the
+            ' One failure here skips every later binding, LoadSettings, the skin list and the
             ' bar captions for this load.
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class SettingsForm6
             ToggleCustomFields(Nothing, Nothing)
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142428582)) & DataAccess.RegistryPath
             ' The title is set first, so it is already in place when the form is translated.
-            TranslationModule.TranslateForm(Me, BarManager1, Nothing)
+            TranslationModule.TranslateForm(Me, _barManager1, Nothing)
         End Try
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class SettingsForm6
                 list.Add(item.Caption)
             Next
 
-            GridHelper.FillComboBoxItems(GetComboBox1, list, True, 12, False)
+            GridHelper.FillComboBoxItems(_comboBox1, list, True, 12, False)
         Catch
         End Try
     End Sub

@@ -81,16 +81,16 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142479622), txt_FileName_Letter_HorAvodot.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480086), txt_FileName_Letter_HorAvodotKniya.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144494402), txt_FileName_Letter_HashbonitMas_EtcMasofetPeraty.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144382150), GetTextEdit1.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144247033), GetCheckEdit1.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144149713), AppHelper.GetLookUpValueOrNull(GetLookUpEdit1, False), RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144382150), _textEdit1.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144247033), _checkEdit1.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144149713), AppHelper.GetLookUpValueOrNull(_lookUpEdit1, False), RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144340446), OptionCheck03.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517566), OptionCheck02.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144128591), GetTextEdit22.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144128591), _textEdit22.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144128595), nm_num_Files_GalyaTompsonAitur.Value, RegistryValueKind.String)
 
             '' lables
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303704), GetCheckEdit3.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303704), _checkEdit3.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303693), GetTextEdit52.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303742), GetTextEdit62.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303721), GetTextEdit7.Text, RegistryValueKind.String)
@@ -99,46 +99,46 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303776), LicenseManager.EncryptText(txt_FileName_Lables_ProductNamePerty.Text, LicenseManager.CipherKey), RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303759), chk_TomsonLbl_tochenMutam.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303801), txt_Lables_MutamPriceEnglishCat.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303787), GetTextEdit72.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303787), _textEdit72.Text, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517607), GetCheckEdit2.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517607), _checkEdit2.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142489048), DescriptionTextBox.Text, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517140), chkNoAssaf.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143665595), GetSpinEdit2.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143665595), _spinEdit2.Value, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143776577), txt_Price_Hashbshb1.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778103), GetTextEdit32.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778092), GetMemoEdit1.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778103), _textEdit32.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778092), _memoEdit1.Text, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518067), GetTextEdit9.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518067), _textEdit9.Text, RegistryValueKind.String)
             ' Like cmbLetterhead_meduyakBwb, the raw EditValue is stored here, so the same Nothing
             ' rule applies.
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518124), GetLookUpEdit2.EditValue, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518124), _lookUpEdit2.EditValue, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480246), GetCheckEdit5.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480556), GetCheckEdit6.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480246), _checkEdit5.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480556), _checkEdit6.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143957857), chkAddPriceListToProductTemp.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517303), OptionCheck12.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488364), AppHelper.GetLookUpValueOrNull(GetLookUpEdit4, False), RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488826), AppHelper.GetLookUpValueOrNull(GetLookUpEdit3, False), RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488654), AppHelper.GetSearchLookUpText(GetSearchLookUpEdit1), RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488364), AppHelper.GetLookUpValueOrNull(_lookUpEdit4, False), RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488826), AppHelper.GetLookUpValueOrNull(_lookUpEdit3, False), RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488654), AppHelper.GetSearchLookUpText(_searchLookUpEdit1), RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144503264), GetTextEdit10.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144503264), _textEdit10.Text, RegistryValueKind.String)
 
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328789), GetCheckEdit7.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328789), _checkEdit7.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144325737), SearchTextBox.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328366), GetTextEdit6.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328366), _textEdit6.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117404), txt_TardesFilename1.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118496), txt_TardesFilename2.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328379), GetTextEdit3.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117424), GetTextEdit2.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328379), _textEdit3.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117424), _textEdit2.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328619), GetTextEdit152.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328642), GetTextEdit16.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328628), GetTextEdit14.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328328), GetTextEdit12.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144105847), GetTextEdit5.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328642), _textEdit16.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328628), _textEdit14.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328328), _textEdit12.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144105847), _textEdit5.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328297), GetTextEdit172.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328555), GetTextEdit112.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117899), txt_TochnitSachar.Text, RegistryValueKind.String)
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517227), GetCheck3.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143653851), OptionCheck11.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1141924278), chk_UpdatePriceVvhikumEsctKabala.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065984), GetTextEdit8.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065984), _textEdit8.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065956), GetCheck7.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142482090), GetCheck6.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142464726), GetCheck8.Checked, RegistryValueKind.DWord)
@@ -192,9 +192,9 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059717), AppHelper.GetLookUpValueText(GetLookUp3), RegistryValueKind.String)
 
             'Emails Defaults
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136830), GetTextEdit13.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136830), _textEdit13.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136812), GetTextEdit123.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136838), GetTextEdit11.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136838), _textEdit11.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136883), GetTextEdit102.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142996809), txt_Mail_Subj_paymentOrders.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142981275), txt_Mail_Subj_forMovil.Text, RegistryValueKind.String)
@@ -206,9 +206,9 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144246947), txt_SickumSyum.Text, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481901), txt_garafHuniaTar.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481906), GetTextEdit15.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481906), _textEdit15.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481833), GetTextEdit142.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481775), GetTextEdit17.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481775), _textEdit17.Text, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481733), NotesMemo.Text, RegistryValueKind.String)
 
@@ -239,20 +239,20 @@ Partial Public NotInheritable Class SettingsForm6
             ' validates and saves that row. Without these two calls, the value the user is still
             ' typing would be left out. If UpdateCurrentRow returns False, this grid is skipped
             ' and its registry value keeps what was stored before.
-            grdViewGaliyaKamutMutamAvour.CloseEditor()
-            If grdViewGaliyaKamutMutamAvour.UpdateCurrentRow() Then
+            _gridView1.CloseEditor()
+            If _gridView1.UpdateCurrentRow() Then
 
                 Dim tbelBlvshurHemAindk As String = String.Empty
 
                 ' DataRowCount counts data rows only. For an empty grid the loop does not run and
                 ' an empty string is stored, which clears the saved list.
-                For VzTavKamutPriceMutamAvor As Integer = 0 To grdViewGaliyaKamutMutamAvour.DataRowCount - 1
+                For VzTavKamutPriceMutamAvor As Integer = 0 To _gridView1.DataRowCount - 1
                     ' Each row adds its first column, a field separator, its second column and a
                     ' row terminator. The terminator also follows the last row. Two rows (A, 5)
                     ' and (B, 7) give A<sep>5<end>B<sep>7<end>. A Nothing cell adds an empty
                     ' string, leaving an empty field. Whoever splits the value must use these same
                     ' two separators and expect an empty last element after the final terminator.
-                    tbelBlvshurHemAindk += grdViewGaliyaKamutMutamAvour.GetRowCellValue(VzTavKamutPriceMutamAvor, CallerVerifier.GetString2(-1144325792)) & CallerVerifier.GetString2(-1144132237) & grdViewGaliyaKamutMutamAvour.GetRowCellValue(VzTavKamutPriceMutamAvor, CallerVerifier.GetString2(-1144325805)) & CallerVerifier.GetString2(-1144028248)
+                    tbelBlvshurHemAindk += _gridView1.GetRowCellValue(VzTavKamutPriceMutamAvor, CallerVerifier.GetString2(-1144325792)) & CallerVerifier.GetString2(-1144132237) & _gridView1.GetRowCellValue(VzTavKamutPriceMutamAvor, CallerVerifier.GetString2(-1144325805)) & CallerVerifier.GetString2(-1144028248)
                 Next
 
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144132241), tbelBlvshurHemAindk, RegistryValueKind.String)
@@ -297,9 +297,9 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142120585), OptionCheck08.Checked, RegistryValueKind.DWord)
 
 
-            grdViewKadamiutSnim.CloseEditor()
-            If grdViewKadamiutSnim.UpdateCurrentRow() Then
-                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(grdViewKadamiutSnim, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
+            FolderGridView1.CloseEditor()
+            If FolderGridView1.UpdateCurrentRow() Then
+                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(FolderGridView1, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142428186), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
 
@@ -361,26 +361,26 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143212005), LogCheckBox.Checked, RegistryValueKind.DWord)
 
 
-            grdViewClientLeads.CloseEditor()
-            If grdViewClientLeads.UpdateCurrentRow() Then
+            FolderGridView3.CloseEditor()
+            If FolderGridView3.UpdateCurrentRow() Then
 
-                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(grdViewClientLeads, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
+                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(FolderGridView3, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059824), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143046848), chkNtfcLeads.Checked, RegistryValueKind.DWord)
 
-            grdViewPaymentStatuses.CloseEditor()
-            If grdViewPaymentStatuses.UpdateCurrentRow() Then
+            FolderGridView2.CloseEditor()
+            If FolderGridView2.UpdateCurrentRow() Then
 
-                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(grdViewPaymentStatuses, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
+                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(FolderGridView2, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341047), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341015), ChkPaymentStatus.Checked, RegistryValueKind.DWord)
 
             ' IsOn of the toggle switch is stored as 1 or 0, like the check boxes.
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143276952), chkPrintListoutPalleton_by_Palleton.IsOn, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143276952), _toggleSwitch1.IsOn, RegistryValueKind.DWord)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142477504), OptionCheck06.Checked, RegistryValueKind.DWord)
 

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub OnStartupItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            If Not GridHelper.ValidateLookUpEdit(GetLookUpEdit1, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(_lookUpEdit1, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142427522)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class SettingsForm6
                 End If
             Catch
             End Try
-            DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinEdit.EditValue)
+            DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinComboBox.EditValue)
             AppHost.AppHost.AppHost.MainBarManager.AutoSaveInRegistry = AutoSaveCheck.Checked
             AppHelper.ApplyTooltipDelay()
             GridHelper.ShowWarningNotice(String.Empty)
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' editor value.
     ''' </summary>
     Private Sub SetSkinFromEditor(sender As System.Object, e As System.EventArgs)
-        DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinEdit.EditValue)
+        DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinComboBox.EditValue)
     End Sub
 
     Private Sub ResetEditorText(sender As System.Object, e As System.EventArgs)
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub NormalizeUserText(sender As System.Object, e As System.EventArgs)
-        GetTextEdit1.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit1.Text)
+        _textEdit1.Text = AppHelper.BrowseForFolderUntilValid(_textEdit1.Text)
     End Sub
 
     Private Sub NormalizeDatabaseText(sender As System.Object, e As System.EventArgs)
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub PreviewEditorText(sender As System.Object, e As System.EventArgs)
-        FormLauncher.ShowTextWindow(GetMemoEdit1.Text, False, 890, 700, String.Empty)
+        FormLauncher.ShowTextWindow(_memoEdit1.Text, False, 890, 700, String.Empty)
     End Sub
 
     ''' <summary>
@@ -176,7 +176,7 @@ Partial Public NotInheritable Class SettingsForm6
         Try
             Dim code As String = LicenseManager.GetSecondaryCode(True)
             If code.Length > 0 Then
-                GetMemoEdit1.Text = code
+                _memoEdit1.Text = code
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142092944)), 5000)
             End If
         Catch
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub SyncEnabledState(sender As System.Object, e As System.EventArgs)
-        GetGroupBox3.Enabled = GetCheckEdit3.Checked
+        GetGroupBox3.Enabled = _checkEdit3.Checked
     End Sub
 
     ''' <summary>
@@ -198,16 +198,16 @@ Partial Public NotInheritable Class SettingsForm6
 
     ''' <summary>
     ''' Builds a connection string from the form, stores it in DataAccess.ControlTypeName and tries
-    ''' to open it. A filled file path in GetTextEdit72 takes priority over both server forms. The
+    ''' to open it. A filled file path in _textEdit72 takes priority over both server forms. The
     ''' stored string keeps its value even when Open fails.
     ''' </summary>
     Private Sub TestConnection(sender As System.Object, e As System.EventArgs)
         Dim connection As New SqlClient.SqlConnection
         Try
-            If GetTextEdit72.Text.Length > 0 Then
+            If _textEdit72.Text.Length > 0 Then
                 ' Exiting here still runs Finally, so the unopened connection is disposed.
-                If Not File.Exists(GetTextEdit72.Text) Then
-                    XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143022710)), GetTextEdit72.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                If Not File.Exists(_textEdit72.Text) Then
+                    XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143022710)), _textEdit72.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
                 ' The shell command runs before the string is built. Its failures are ignored so
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class SettingsForm6
                     DataAccess.RunShellCommandAlt(GetTextEdit52.Text, Nothing, False, True)
                 Catch
                 End Try
-                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144303539) & GetTextEdit52.Text & CallerVerifier.GetString2(-1144516173) & GetTextEdit72.Text & CallerVerifier.GetString2(-1144028248)
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144303539) & GetTextEdit52.Text & CallerVerifier.GetString2(-1144516173) & _textEdit72.Text & CallerVerifier.GetString2(-1144028248)
             Else
                 ' With SQL authentication the user and password fields are included. The Windows
                 ' authentication form below leaves them out, which is why SyncPairEnabledState
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class SettingsForm6
 
     Private Sub FormatInputText(sender As System.Object, e As System.EventArgs)
         Try
-            GetTextEdit9.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144197401), GetTextEdit9.Text, False, CallerVerifier.GetString2(-1144197463), String.Empty)
+            _textEdit9.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144197401), _textEdit9.Text, False, CallerVerifier.GetString2(-1144197463), String.Empty)
         Catch
         End Try
     End Sub
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub HideFirstGridColumn(sender As System.Object, e As System.EventArgs)
         Try
-            GetSearchLookUpEdit1.Properties.View.Columns(0).Visible = False
+            _searchLookUpEdit1.Properties.View.Columns(0).Visible = False
         Catch
         End Try
     End Sub
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(EntriesGridView)
+                GridHelper.DeleteSelectedRows2(_gridView1)
             End If
         End If
     End Sub
@@ -334,7 +334,7 @@ Partial Public NotInheritable Class SettingsForm6
 
     Private Sub FormatPathText(sender As System.Object, e As System.EventArgs)
         Try
-            GetTextEdit72.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1142427369), GetTextEdit72.Text, False, TranslationModule.Translate(CallerVerifier.GetString2(-1142426899)), String.Empty)
+            _textEdit72.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1142427369), _textEdit72.Text, False, TranslationModule.Translate(CallerVerifier.GetString2(-1142426899)), String.Empty)
         Catch
         End Try
     End Sub
@@ -360,8 +360,8 @@ Partial Public NotInheritable Class SettingsForm6
     Private Sub RunQueryAndShowRows(sender As System.Object, e As System.EventArgs)
         Dim ds As DataSet
         Try
-            Dim client As New SoapDataClient(ServiceAddressEdit.Text, GetTextEdit15.Text, GetTextEdit142.Text)
-            If GetTextEdit17.Text.Length > 0 Then client.Endpoint(GetTextEdit17.Text)
+            Dim client As New SoapDataClient(ServiceAddressEdit.Text, _textEdit15.Text, GetTextEdit142.Text)
+            If _textEdit17.Text.Length > 0 Then client.Endpoint(_textEdit17.Text)
             If NotesMemo.Text.Length > 0 Then client.RequestTemplate(NotesMemo.Text)
             ds = client.Fetch(GetTextEdit142.Text)
             ' A Nothing result gets an information message and nothing else.
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(DetailsGridView)
+                GridHelper.DeleteSelectedRows2(FolderGridView1)
             End If
         End If
     End Sub
@@ -452,9 +452,9 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub UpdateImagePreview(sender As System.Object, e As System.EventArgs)
         If File.Exists(GetTextEdit172.Text) Then
-            GetPictureEdit1.Image = Drawing.Image.FromFile(GetTextEdit172.Text)
+            _pictureEdit1.Image = Drawing.Image.FromFile(GetTextEdit172.Text)
         Else
-            GetPictureEdit1.Image = Nothing
+            _pictureEdit1.Image = Nothing
         End If
     End Sub
 
@@ -501,7 +501,7 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(LinksGridView)
+                GridHelper.DeleteSelectedRows2(FolderGridView3)
             End If
         End If
     End Sub
@@ -510,7 +510,7 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(TagsGridView)
+                GridHelper.DeleteSelectedRows2(FolderGridView2)
             End If
         End If
     End Sub

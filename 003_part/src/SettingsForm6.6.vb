@@ -82,7 +82,7 @@ Partial Public NotInheritable Class SettingsForm6
             If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value) Then _textEdit52.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value)
             If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value) Then _textEdit62.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value)
             If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value) Then _textEdit7.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value)
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value) Then txtWeb().Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value)
+            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value) Then txtWeb.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value)
 
             ' Only DBNull is filtered here. An empty string leaves iProses empty, so no alert is
             ' shown.
@@ -100,11 +100,11 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
-        If xtcMain().SelectedTabPage Is _tabPage2 Then
+        If _tabControl1.SelectedTabPage Is _tabPage2 Then
             ' The group is only hidden here, never shown again, so it stays hidden for the rest of
             ' this form's life.
             If CBool(LicenseManager.IsSeatFree()) Then
-                grcJsNoPesanZzzClosed().Visible = False
+                grcJsNoPesanZzzClosed.Visible = False
             End If
         End If
     End Sub
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub OpenReportOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            MainToolbar().Enabled = False
+            _barDock1.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' All three openers pass the same lookup key, and only the second string argument to
             ' the editor differs between them.
@@ -130,14 +130,14 @@ Partial Public NotInheritable Class SettingsForm6
         Catch ex As System.Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            MainToolbar().Enabled = True
+            _barDock1.Enabled = True
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
     Private Sub OpenReportTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            MainToolbar().Enabled = False
+            _barDock1.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) = False Then
                 Dim frm As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing,
@@ -148,14 +148,14 @@ Partial Public NotInheritable Class SettingsForm6
         Catch ex As System.Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            MainToolbar().Enabled = True
+            _barDock1.Enabled = True
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
     Private Sub OpenReportThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            MainToolbar().Enabled = False
+            _barDock1.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) = False Then
                 Dim frm As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing,
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class SettingsForm6
         Catch ex As System.Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            MainToolbar().Enabled = True
+            _barDock1.Enabled = True
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub

@@ -578,7 +578,10 @@ namespace DevExpress.XtraBars
         public event ItemClickEventHandler ItemClick;
         internal void RaiseItemClick(ItemClickEventArgs e) { ItemClick?.Invoke(this, e); }
 
-        public Control Form { get { return form; } set { form = value; if (initCount == 0) Build(); } }
+        public Control Form { get { return form; } set { form = value; if (form is Form f) f.FormClosed += (s, e) => { if (AutoSaveInRegistry && !string.IsNullOrEmpty(RegistryPath)) SaveLayoutToRegistry(RegistryPath); }; if (initCount == 0) Build(); } }
+        // When set, the layout is saved under RegistryPath as the form closes.
+        public bool AutoSaveInRegistry { get; set; }
+        public string RegistryPath { get; set; }
         public BarItems Items { get; }
         public Bars Bars { get; }
         public BarManagerCollection<BarDockControl> DockControls { get; }
