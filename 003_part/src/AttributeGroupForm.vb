@@ -312,7 +312,7 @@ Public NotInheritable Class AttributeGroupForm
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Aizpildiet banku kontu!"), 10000)
                 Exit Sub
             End If
-            Dim tmp_MainView_GridView As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot55().GetGridView()
+            Dim tmp_MainView_GridView As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot55().RecordGridView
             ' Commit any edit still open in the child grid first, so it is not mixed into the rows
             ' appended below.
             tmp_MainView_GridView.CloseEditor()

@@ -165,7 +165,7 @@ Partial Class DataBrowserForm
                     ' The slot may be empty, so it is checked before the main screen is asked to
                     ' refresh.
                     If ServiceRegistry.GetSlot86() IsNot Nothing Then
-                        ServiceRegistry.GetSlot86().gtj(Nothing, Nothing)
+                        ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
                     End If
                     _isSaved = True
                     ' Saved and clean state is set before Close, so any check of these flags
@@ -286,7 +286,7 @@ Partial Class DataBrowserForm
                 ' unchanged.
                 _isDirty = False
                 If ServiceRegistry.GetSlot86() IsNot Nothing Then
-                    ServiceRegistry.GetSlot86().gtj(Nothing, Nothing)
+                    ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
                     ' Counters are updated only when both the registry slot and a grid view are
                     ' present.
                     If _gridView IsNot Nothing Then

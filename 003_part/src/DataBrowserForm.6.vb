@@ -335,7 +335,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             ShowRecord(_currentId)
 
                             If Not ServiceRegistry.GetSlot86() Is Nothing Then
-                                ServiceRegistry.GetSlot86().ReloadData(Nothing, Nothing)
+                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
                                 If Not _gridView Is Nothing Then UpdateCounters()
                             End If
 

@@ -286,7 +286,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             GridHelper.ShowWarningNotice(StatusMessage)
                             ShowRecord(_currentId)
                             If ServiceRegistry.GetSlot86() IsNot Nothing And ImportMode = 1 Then
-                                ServiceRegistry.GetSlot86().RefreshList(Nothing, Nothing)
+                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
                                 If _gridView IsNot Nothing Then UpdateCounters()
                             End If
                             Flag = True

@@ -157,7 +157,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             ' counters, so the new reference is visible.
                             Me.ShowRecord(Me._currentId)
                             If Not ServiceRegistry.GetSlot86() Is Nothing Then
-                                ServiceRegistry.GetSlot86().cbo_Toko_SelectedIndexChanged(Nothing, Nothing)
+                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
                                 If Not Me._gridView Is Nothing Then
                                     Me.UpdateCounters()
                                 End If

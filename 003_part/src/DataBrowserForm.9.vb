@@ -330,7 +330,7 @@ Partial Public Class DataBrowserForm
                             ShowRecord(_currentId)
 
                             If ServiceRegistry.GetSlot86() IsNot Nothing Then
-                                ServiceRegistry.GetSlot86().RefreshData(Nothing, Nothing)
+                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
                                 ' Counters are updated only when the slot is present and a grid
                                 ' view exists.
                                 If (_gridView IsNot Nothing) Then UpdateCounters()

@@ -210,7 +210,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
                 ' The slot may be empty, in which case no reload happens.
                 If Not ServiceRegistry.GetSlot16 Is Nothing Then
-                    ServiceRegistry.GetSlot16.ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot16.RefreshGridFilters(Nothing, Nothing)
                 End If
 
                 ' Both flags are set before Close, so they already hold their final values when
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class DataEntryForm5
                     ' Cleared once the save succeeds, whether or not publishing ran.
                     _isDirty = False
                     If Not ServiceRegistry.GetSlot16 Is Nothing Then
-                        Call ServiceRegistry.GetSlot16.ReloadData(Nothing, Nothing)
+                        Call ServiceRegistry.GetSlot16.RefreshGridFilters(Nothing, Nothing)
                         ' RefreshGridFocus runs only when the slot exists and _gridView is set.
                         If Not _gridView Is Nothing Then
 

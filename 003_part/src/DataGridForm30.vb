@@ -279,7 +279,7 @@ Public Class DataGridForm30
                 ' the form is about to go away.
                 If RicaricaListinoFornitore Then
                     MostraDati()
-                    ServiceRegistry.GetSlot57().AddStatusEditor()
+                    ServiceRegistry.GetSlot57().PopulateDataGrid()
                 End If
             End If
             '
@@ -368,7 +368,7 @@ Public Class DataGridForm30
                 GridHelper.ShowTimedAlert("", 10000)
                 Exit Sub
             End If
-            Dim gvCollegata As GridView = ServiceRegistry.GetSlot57().DataView()
+            Dim gvCollegata As GridView = ServiceRegistry.GetSlot57().GridView1
             ' Pending edits in the linked grid are committed first so the new rows do not merge
             ' with an unfinished one.
             gvCollegata.CloseEditor()
@@ -408,7 +408,7 @@ Public Class DataGridForm30
         Try
             ' Keeps the linked window in step with the focused row; any failure is ignored so
             ' moving between rows is never blocked.
-            ServiceRegistry.GetSlot57().LoadSelectedId()
+            ServiceRegistry.GetSlot57().PopulateDataGrid()
             '
         Catch
         End Try

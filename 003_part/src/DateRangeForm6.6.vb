@@ -37,7 +37,7 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub ShowMainWindow(aa As Object, as1 As EventArgs)
         Try
             AppHost.cour().Show(Me)
-            ServiceRegistry.GetSlot116().Txthalizalecek.Text = SearchText.Text
+            ServiceRegistry.GetSlot116().FilePathText.Text = SearchText.Text
         Catch
         End Try
     End Sub

@@ -63,7 +63,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If TrySave(False) = True Then
                     _isDirty = False
                     If (ServiceRegistry.GetSlot15() IsNot Nothing) Then
-                        ServiceRegistry.GetSlot15().RefreshItems(Nothing, Nothing)
+                        ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
                         If _gridView IsNot Nothing Then
                             UpdateCaptions()
                         End If

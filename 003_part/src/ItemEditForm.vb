@@ -171,12 +171,12 @@ Public NotInheritable Class ItemEditForm
         Try
 
             ' Nothing means the record's sheet is already closed, and this window then stays open.
-            Dim sk As DevExpress.XtraEditors.CheckButton = ServiceRegistry.GetSlot44().ck_Selezionato("ANAGRAFICAGA", CStr(_IdPrg))
+            Dim sk As DevExpress.XtraEditors.CheckButton = ServiceRegistry.GetSlot44().FindCheckButton("ANAGRAFICAGA", CStr(_IdPrg))
             If sk Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("La scheda risulta già chiusa"), TranslationModule.Translate("Avviso"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' The sheet's button is removed from the main container before this window closes.
-                ServiceRegistry.GetSlot44().shwMain.Controls.Remove(sk)
+                ServiceRegistry.GetSlot44().GetEntryPanel.Controls.Remove(sk)
                 Me.Close()
             End If
 

@@ -194,7 +194,7 @@ Public NotInheritable Class LookUpGridForm
 
 #Region " Bar Buttons "
 
-    Private Sub PopulateDataGrid()
+    Public Sub PopulateDataGrid()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The list passed to the delete and save helpers. It is cleared so a reload starts

@@ -475,7 +475,7 @@ Public NotInheritable Class ManufacturerGridForm
 
         Try
 
-            ServiceRegistry.GetSlot57().ReloadData()
+            ServiceRegistry.GetSlot57().PopulateDataGrid()
 
         Catch
         End Try

@@ -190,7 +190,7 @@ Public NotInheritable Class PaymentEditForm
                 ReportContext.PrintState.ParLoadFunction(Me, insertedNum, False, True, True, True, True)
                 ' The form closes only when that other window is open to be refreshed.
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().eku_Refresh_bt_Click(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().AppStoreLoad(main_id)

@@ -197,7 +197,7 @@ Public NotInheritable Class PaymentEntryForm
                 PostingService.UpdatePostingStatus(IrsaliyeID, 14)
                 ReportContext.PrintState.yqt(Me, NewID, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().aqtr(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then

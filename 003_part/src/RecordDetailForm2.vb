@@ -156,7 +156,7 @@ Public NotInheritable Class RecordDetailForm2
                 XtraMessageBox.Show(TranslationModule.Translate("Kayıt bulunamadı."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            ServiceRegistry.GetSlot44().ButtonPanel.Controls.Remove(xcx)
+            ServiceRegistry.GetSlot44().GetEntryPanel.Controls.Remove(xcx)
             Me.Close()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -199,7 +199,7 @@ Public Class RecordEditForm14
                 ' The refresh calls run only when SimpanKonversi returns True, which happens only
                 ' after the transaction has committed.
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().nmr(buky)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().aqtr(Nothing, Nothing)
+                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                 ServiceRegistry.GetSlot90().nmr(buky)
                 Close()
             End If

@@ -158,7 +158,7 @@ Public NotInheritable Class RecordEditForm15
             If SaveRecord() Then
                 ReportContext.PrintState.yqt(Me, newRecordId, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().aqtr(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
             End If

@@ -253,7 +253,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
                     If DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) > 0 Then
                         If ServiceRegistry.GetSlot31() Is Nothing Then CType(AppHost.AppHost.GetRecordForm(), Form).Show(Me)
-                        ServiceRegistry.GetSlot31().ReloadRecords()
+                        ServiceRegistry.GetSlot31().HandleView()
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142770139)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If

@@ -274,7 +274,7 @@ Partial Public NotInheritable Class RecordEditForm4
                     ' is skipped.
                     If Not ServiceRegistry.GetSlot92() Is Nothing Then ServiceRegistry.GetSlot92().RefreshList(Nothing, Nothing)
                     If Not ServiceRegistry.GetSlot91() Is Nothing Then
-                        ServiceRegistry.GetSlot91().RefreshItems(Nothing, Nothing)
+                        ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                         Me.Close()
                     End If
                     Me.Close()

@@ -307,7 +307,7 @@ Partial Public NotInheritable Class RecordEditForm5
                             If ServiceRegistry.GetSlot30() Is Nothing Then
                                 AppHost.AppHost.GetInstance().Show(Me)
                             End If
-                            ServiceRegistry.GetSlot30().BuildStatistics()
+                            ServiceRegistry.GetSlot30().ReloadData()
                         Catch ex As Exception
                         Finally
                             SplashScreenManager.CloseForm(False)

@@ -66,7 +66,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Finally
             SelectRowDetails(e.FocusedRowHandle)
             CalculateTotals()
-            If ServiceRegistry.GetSlot30() IsNot Nothing Then ServiceRegistry.GetSlot30().RefreshSummary()
+            If ServiceRegistry.GetSlot30() IsNot Nothing Then ServiceRegistry.GetSlot30().ReloadData()
         End Try
     End Sub
 

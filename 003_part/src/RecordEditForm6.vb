@@ -394,7 +394,7 @@ Public NotInheritable Class RecordEditForm6
             SaveButton.Enabled = False
             If SaveRecord() Then
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().RefreshRecord(recordId)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().ReloadItem_ItemClick(Nothing, Nothing)
+                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(recordId, 4)
                 ServiceRegistry.GetSlot90().RefreshRecord(recordId)
                 Me.Close()

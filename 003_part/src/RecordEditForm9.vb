@@ -303,7 +303,7 @@ Public NotInheritable Class RecordEditForm9
             Me.SimpleButton1.Enabled = False
             If SaveReturn() Then
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().RefreshRecord(recordId)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshItem_ItemClick(Nothing, Nothing)
+                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(recordId, 3)
                 ' Slot 90 is refreshed again after the status change so it shows the updated
                 ' status.

@@ -419,7 +419,7 @@ Public NotInheritable Class RecordForm3
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                     If Not ServiceRegistry.GetSlot83() Is Nothing Then
 
-                        ServiceRegistry.GetSlot83().RefreshData(Nothing, Nothing)
+                        ServiceRegistry.GetSlot83().RefreshFilter(Nothing, Nothing)
                     End If
 
                     ' The deleted record must not trigger a save prompt on close.
@@ -453,7 +453,7 @@ Public NotInheritable Class RecordForm3
                 LicenseManager.UpdateUsageDate(Me.dateEdit.DateTime)
 
                 If Not ServiceRegistry.GetSlot83() Is Nothing Then
-                    ServiceRegistry.GetSlot83().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSlot83().RefreshFilter(Nothing, Nothing)
 
                     ' The row count is refreshed only when slot 83 exists and a source view was
                     ' passed.

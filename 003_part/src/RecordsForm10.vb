@@ -429,7 +429,7 @@ Public Class RecordsForm10
 
     Private Sub DataView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles DataView.FocusedRowChanged
         Try
-            ServiceRegistry.GetSlot57().StatusbarXtraFormGridUpdate()
+            ServiceRegistry.GetSlot57().PopulateDataGrid()
         Catch ex As Exception
 
         End Try
