@@ -263,7 +263,7 @@ Public NotInheritable Class AllocationForm2
                 If Me.cronvinculociones = 1 Then
                     ServiceRegistry.GetSlot33().asov(consultas, -1, -1)
                 Else
-                    ServiceRegistry.GetSlot08().cdia(consultas, -1, -1)
+                    ServiceRegistry.GetSlot08().AppendRow(consultas, -1, -1)
                 End If
 
                 Dim focusrow As Integer = gridVista.FocusedRowHandle
@@ -283,9 +283,9 @@ Public NotInheritable Class AllocationForm2
                 ' Nothing.
                 If Not ServiceRegistry.GetSlot08() Is Nothing Then
                     If ModeSwitch.EditValue = False Then
-                        ServiceRegistry.GetSlot08().cdju()
+                        ServiceRegistry.GetSlot08().CalculateTotals()
                     Else
-                        ServiceRegistry.GetSlot08().cdjt()
+                        ServiceRegistry.GetSlot08().CalculateTotals()
                     End If
                 ElseIf Not ServiceRegistry.GetSlot33() Is Nothing Then
                     ServiceRegistry.GetSlot33().asox(focusrow)

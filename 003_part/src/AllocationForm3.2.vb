@@ -27,7 +27,7 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.GetSlot08().AllocationMenuItem.Checked = False
+            ServiceRegistry.GetSlot08().DetailViewCheckItem.Checked = False
         Catch ex As Exception
 
         End Try
@@ -64,8 +64,8 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Sub LoadDetailFields()
         Try
-            If ServiceRegistry.GetSlot08().CodeFilterEdit.Text.Length > 0 Then
-                Dim sqlCert As String = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958388), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722407) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958426), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722463) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958493), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143018658), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722479) & ServiceRegistry.GetSlot08().CodeFilterEdit.Text & CallerVerifier.GetString2(-1144100262)
+            If ServiceRegistry.GetSlot08().CodeTextEdit.Text.Length > 0 Then
+                Dim sqlCert As String = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958388), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722407) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958426), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722463) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958493), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143018658), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722479) & ServiceRegistry.GetSlot08().CodeTextEdit.Text & CallerVerifier.GetString2(-1144100262)
                 If DataAccess.IsDirty Then
                     Dim rezim As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlCert, True)
                     If rezim.HasRows Then
@@ -117,11 +117,11 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Function GetRateTypeLabel() As String
         Try
-            If ServiceRegistry.GetSlot08().PeriodType = 1 Then
+            If ServiceRegistry.GetSlot08().DocumentMode = 1 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
-            ElseIf ServiceRegistry.GetSlot08().PeriodType = 2 Then
+            ElseIf ServiceRegistry.GetSlot08().DocumentMode = 2 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823792))
-            ElseIf ServiceRegistry.GetSlot08().PeriodType = 3 Then
+            ElseIf ServiceRegistry.GetSlot08().DocumentMode = 3 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144232838))
             Else
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
@@ -132,8 +132,8 @@ Partial Public NotInheritable Class AllocationForm3
     End Function
     Public Sub LoadItemGrid()
         Try
-            If ServiceRegistry.GetSlot08().SelectedCode.Length > 0 Then
-                _currentCode = ServiceRegistry.GetSlot08().SelectedCode
+            If ServiceRegistry.GetSlot08().DocumentName.Length > 0 Then
+                _currentCode = ServiceRegistry.GetSlot08().DocumentName
             Else
                 _currentCode = CallerVerifier.GetString2(-1144232732)
             End If
@@ -191,18 +191,18 @@ Partial Public NotInheritable Class AllocationForm3
             End If
             itemCodsiruta = CInt(GetGridView33.GetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144101327))))
             Dim cotaTVASyntheses As Decimal = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & itemCodsiruta.ToString & CallerVerifier.GetString2(-1144100262))
-            _currentCode = ServiceRegistry.GetSlot08().SelectedCode
+            _currentCode = ServiceRegistry.GetSlot08().DocumentName
 
-            If _currentCode.Length > 0 And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And ServiceRegistry.GetSlot08().CalculateBalances Then
-                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().AccountEdit, String.Empty, False, False) Then
-                    accountId = CInt(ServiceRegistry.GetSlot08().AccountEdit.EditValue)
+            If _currentCode.Length > 0 And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And ServiceRegistry.GetSlot08().ReadAmountsEnabled Then
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
+                    accountId = CInt(ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue)
                 Else
                     accountId = 0
                 End If
                 If DataAccess.IsDirty Then
-                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().ReferenceDateEdit.DateTime, CType(Nothing, SqlCommand), Nothing)
+                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().StartDateEdit.DateTime, CType(Nothing, SqlCommand), Nothing)
                 Else
-                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().ReferenceDateEdit.DateTime, CType(Nothing, OleDbCommand), Nothing)
+                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().StartDateEdit.DateTime, CType(Nothing, OleDbCommand), Nothing)
                 End If
             Else
                 unitAmount = 0
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class AllocationForm3
                 GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(unitAmount, FormLauncher.RoundingDigits))
                 GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1142790215)), Math.Round(unitAmount + unitAmount * (1 + cotaTVASyntheses) / 100, FormLauncher.RoundingDigits))
                 GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144123361)), extraAmount)
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildReportSql(itemCodsiruta, accountId, FormLauncher.LineCount, ServiceRegistry.GetSlot08().IncludeDetails, ServiceRegistry.GetSlot08().ReferenceDateEdit.DateTime))
+                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildReportSql(itemCodsiruta, accountId, FormLauncher.LineCount, ServiceRegistry.GetSlot08().KeepOriginalPrice, ServiceRegistry.GetSlot08().StartDateEdit.DateTime))
             End If
 
         Catch ex As Exception
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class AllocationForm3
         Try
             Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
             If Not ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(rowPartHandler) Then
-                GetTextBox06.EditValue = GetTextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().SignFactor * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+                GetTextBox06.EditValue = GetTextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().DocumentSign * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch ex As Exception
         End Try
@@ -281,16 +281,16 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Function BuildRateFilter() As String
         If DataAccess.IsDirty Then
-            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142722004) & ServiceRegistry.GetSlot08().AccountEdit.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142722004) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
         Else
-            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142733766) & ServiceRegistry.GetSlot08().AccountEdit.EditValue & CallerVerifier.GetString2(-1144051193)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142733766) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193)
         End If
     End Function
 
     Public Sub RefreshDetails()
         Try
-            If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().AccountEdit, String.Empty, False, False) Then
-                _owner = ServiceRegistry.GetSlot08().AccountEdit.Text
+            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
+                _owner = ServiceRegistry.GetSlot08().ProductSearchLookUp.Text
                 GetGrid47.DataSource = DataAccess2.FillDataTable(BuildRateFilter(), CallerVerifier.GetString2(-1144099859))
                 GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144789137))
                 GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144113049))
@@ -308,7 +308,7 @@ Partial Public NotInheritable Class AllocationForm3
                     GetGrid38.DataSource = Nothing
                 Else
                     GetGroup37.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().AccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
                     GetGrid38.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
                     GetGridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
                     GridHelper.FormatAlternateNumericColumn(GetGridView39, CallerVerifier.GetString2(-1144234618))

@@ -43,9 +43,9 @@ Partial Public NotInheritable Class AllocationForm3
             DataAccess.AddDecimalColumn(dt, CallerVerifier.GetString2(-1142728112), True, String.Empty, 0D, -1)
             DataAccess.AddDecimalColumn(dt, CallerVerifier.GetString2(-1144236728), True, String.Empty, 0D, -1)
 
-            Dim gv As GridView = ServiceRegistry.GetSlot08().GetItemsGridView()
+            Dim gv As GridView = ServiceRegistry.GetSlot08().MainGridView
             Dim savik As Decimal
-            Dim costCol As GridColumn = ServiceRegistry.GetSlot08().GetItemsGridView().Columns(CallerVerifier.GetString2(-1144126548))
+            Dim costCol As GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns(CallerVerifier.GetString2(-1144126548))
             savik = 0D
             Dim fakt As Decimal
             fakt = 0D

@@ -166,8 +166,8 @@ Public NotInheritable Class DataViewerForm
     Private Sub LoadSelection()
         Try
             ' A group row in the list resets the ids, so a following LoadTable returns Nothing.
-            Dim indx As Int32 = ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().FocusedRowHandle
-            If ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().IsGroupRow(indx) Then
+            Dim indx As Int32 = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
+            If ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(indx) Then
                 'Nếu là các dòng gộp ngành
                 ClearGrid()
                 _currentRecordId = 0
@@ -175,13 +175,13 @@ Public NotInheritable Class DataViewerForm
                 _selectedId = 0
             Else
                 'Nếu là dòng dữ liệu
-                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.ColumnByFieldName("sysro_rsidnb")
-                _currentRecordId = CInt(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, giuID))
-                _selectedId = CInt(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.ColumnByFieldName("sysro_rsidtk")))
-                _selectedTitle = CStr(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.ColumnByFieldName("sysro_rssomm")))
+                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rsidnb")
+                _currentRecordId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, giuID))
+                _selectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rsidtk")))
+                _selectedTitle = CStr(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rssomm")))
                 Me.Text = "Cập nhật điều chỉnh phiếu: " + _selectedTitle
                 'Lấy thông tin số dư đầu
-                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.ColumnByFieldName("DCVAL")), FormLauncher.UnitPrecision).ToString
+                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("DCVAL")), FormLauncher.UnitPrecision).ToString
                 ' _rowTotal and _selectedId must both be positive before the key lists are read;
                 ' otherwise the grid is cleared.
                 _rowTotal = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144315160) + CStr(_currentRecordId) + CallerVerifier.GetString2(-1144100262))
@@ -277,18 +277,18 @@ Public NotInheritable Class DataViewerForm
             DataGrid.ForceInitialize()
             ' This reads the same fields as LoadSelection but does not load keys or bind the grid;
             ' that happens in ReloadData.
-            Dim indx As Int32 = ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().FocusedRowHandle
-            If ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().IsGroupRow(indx) Then
+            Dim indx As Int32 = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
+            If ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(indx) Then
                 'Nếu là các dòng gộp ngành
                 _currentRecordId = 0
                 _selectedTitle = String.Empty
                 _selectedId = 0
             Else
                 'Nếu là dòng dữ liệu
-                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.Item("sysro_rsidnb")
-                _currentRecordId = CInt(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, giuID))
-                _selectedId = CInt(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.ColumnByFieldName("sysro_rsidtk")))
-                _selectedTitle = CStr(ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().GetRowCellValue(indx, ServiceRegistry.GetSlot08().__nebe8926668d8c5e34c784c34().Columns.ColumnByFieldName("sysro_rssomm")))
+                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.Item("sysro_rsidnb")
+                _currentRecordId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, giuID))
+                _selectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rsidtk")))
+                _selectedTitle = CStr(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rssomm")))
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -254,14 +254,14 @@ Partial Public NotInheritable Class ExportHelper
                 End If
             ElseIf documentKind = 2 Then
                 Try
-                    mVatPercent = ServiceRegistry.GetSlot08().GetVatPercent(CInt(mCategory.ToString))
+                    mVatPercent = ServiceRegistry.GetSlot08().QuerySourcePrice(CInt(mCategory.ToString))
                     view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144125052)), mVatPercent)
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143883769) & ex.Message.ToString, 10000)
                 End Try
             ElseIf documentKind = 3 Then
                 Try
-                    mVatPercent = ServiceRegistry.GetSlot09().GetVatPercent(CInt(mCategory.ToString))
+                    mVatPercent = ServiceRegistry.GetSlot09().QueryRowValue(CInt(mCategory.ToString))
                     view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144125052)), mVatPercent)
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143883769) & ex.Message.ToString, 10000)

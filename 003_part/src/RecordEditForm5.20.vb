@@ -75,7 +75,7 @@ Partial Public NotInheritable Class RecordEditForm5
             If _isLoading Then Exit Sub
             If ServiceRegistry.GetSlot22() Is Nothing Then Exit Sub
             If DetailGridView.IsGroupRow(focusedrowhandlle) = False Then
-                ServiceRegistry.GetSlot22().BalanceTextEdit.EditValue = ServiceRegistry.GetSlot22().TotalAmountTextEdit.EditValue - (-1 * DocumentSign * DetailGridView.GetRowCellValue(focusedrowhandlle, DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+                ServiceRegistry.GetSlot22().TextBox06.EditValue = ServiceRegistry.GetSlot22().TextBox04.EditValue - (-1 * DocumentSign * DetailGridView.GetRowCellValue(focusedrowhandlle, DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch
         End Try
@@ -90,17 +90,17 @@ Partial Public NotInheritable Class RecordEditForm5
                 Dim columnVrvsaVozila As GridColumn = DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
                 Dim columnVrsta As GridColumn = DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144745529))
                 If DetailGridView.GetRowCellValue(rowhandle, columnVrvsaVozila) Is DBNull.Value Then
-                    ServiceRegistry.GetSlot22().TypeNameTextEdit.Text = CallerVerifier.GetString2(-1143014879)
+                    ServiceRegistry.GetSlot22().TextBox11.Text = CallerVerifier.GetString2(-1143014879)
                     Exit Sub
                 End If
-                ServiceRegistry.GetSlot22().SelectedRowHandle = rowhandle
-                ServiceRegistry.GetSlot22().SelectedItemId = CInt(DetailGridView.GetRowCellValue(rowhandle, columnVrvsaVozila))
-                ServiceRegistry.GetSlot22().TypeNameTextEdit.Text = CStr(DetailGridView.GetRowCellValue(rowhandle, columnVrsta))
-                ServiceRegistry.GetSlot22().LoadDetails()
-                ServiceRegistry.GetSlot22().LoadHistory()
-                ServiceRegistry.GetSlot22().DetailTabControl.SelectedTabPage = ServiceRegistry.GetSlot22().FirstTabPage
+                ServiceRegistry.GetSlot22().Itm = rowhandle
+                ServiceRegistry.GetSlot22().TargetId = CInt(DetailGridView.GetRowCellValue(rowhandle, columnVrvsaVozila))
+                ServiceRegistry.GetSlot22().TextBox11.Text = CStr(DetailGridView.GetRowCellValue(rowhandle, columnVrsta))
+                ServiceRegistry.GetSlot22().LoadEditors()
+                ServiceRegistry.GetSlot22().LoadBatchGrid()
+                ServiceRegistry.GetSlot22().TabControl01.SelectedTabPage = ServiceRegistry.GetSlot22().TabPage03
             Else
-                ServiceRegistry.GetSlot22().ClearDetails()
+                ServiceRegistry.GetSlot22().LoadEntry()
             End If
         Catch
         End Try

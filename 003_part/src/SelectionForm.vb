@@ -26,7 +26,7 @@ Public NotInheritable Class SelectionForm
             If selectionMode = 1 Then
                 PreviousEdit.EditValue = ServiceRegistry.GetSlot33().GrandTotalEdit.EditValue
             Else
-                PreviousEdit.EditValue = ServiceRegistry.GetSlot08().GrandTotalEdit.EditValue
+                PreviousEdit.EditValue = ServiceRegistry.GetSlot08().QuantityTextEdit3.EditValue
             End If
             LoadSettings()
             LoadPromoButtons()
@@ -214,7 +214,7 @@ Public NotInheritable Class SelectionForm
                         If selectionMode = 1 Then
                             ServiceRegistry.GetSlot33().AddPromoCode(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         Else
-                            ServiceRegistry.GetSlot08().AddPromoCode(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
+                            ServiceRegistry.GetSlot08().AppendDetailedRow(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         End If
                     Loop
                 End If
@@ -227,7 +227,7 @@ Public NotInheritable Class SelectionForm
                         If selectionMode = 1 Then
                             ServiceRegistry.GetSlot33().AddPromoCode(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         Else
-                            ServiceRegistry.GetSlot08().AddPromoCode(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
+                            ServiceRegistry.GetSlot08().AppendDetailedRow(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         End If
                     Loop
                 End If

@@ -383,7 +383,7 @@ Public NotInheritable Class SelectionForm5
             End If
             ' The form closes only after sendtobck returns. Errors are swallowed and leave the
             ' form open.
-            ServiceRegistry.GetSlot08().sendtobck(box)
+            ServiceRegistry.GetSlot08().AppendRow(box)
             Me.Close()
         Catch
         End Try
@@ -430,7 +430,7 @@ Public NotInheritable Class SelectionForm5
             MainGridView.CloseEditor()
             Dim dr As DataRow = MainGridView.GetDataRow(MainGridView.FocusedRowHandle)
             box = dr("RecID")
-            ServiceRegistry.GetSlot08().sendtobck(box)
+            ServiceRegistry.GetSlot08().AppendRow(box)
         Catch
         End Try
     End Sub

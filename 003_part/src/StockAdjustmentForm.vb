@@ -128,7 +128,7 @@ Public NotInheritable Class StockAdjustmentForm
             ' Slot 33 is used only when slot 08 is absent. With neither, only the grid cell
             ' changes.
             If Not ServiceRegistry.GetSlot08() Is Nothing Then
-                If DirectionToggle.EditValue = False Then ServiceRegistry.GetSlot08().ChangeBookUnits() Else ServiceRegistry.GetSlot08().ChangeBookUnitsOut()
+                ServiceRegistry.GetSlot08().CalculateTotals()
             Else
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().SetTotUnitsOnOwnBook(_row)
             End If
