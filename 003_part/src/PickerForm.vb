@@ -254,28 +254,28 @@ Public NotInheritable Class PickerForm
     Private Sub OnItemSelected(id As Integer, displayText As String)
         Try
             ' Only targets 1, 2 and 3 write a selection. Any other value, including the default 0,
-            ' writes nothing but still closes the form and runs EndSelection.
+            ' writes nothing but still closes the form and runs ShowSummaryText.
             If target = 1 Then
                 ProcessingState.PrimaryLayout.SelectedId1 = id
                 ProcessingState.PrimaryLayout.SelectedText1 = displayText
-                ServiceRegistry.GetSlot95().ApplySelection1()
+                ServiceRegistry.GetSlot95().LoadOpeningBalance()
             ElseIf target = 2 Then
                 ProcessingState.PrimaryLayout.SelectedId2 = id
                 ProcessingState.PrimaryLayout.SelectedText2 = displayText
-                ServiceRegistry.GetSlot95().ApplySelection2()
+                ServiceRegistry.GetSlot95().RefreshTotalLabel()
             ElseIf target = 3 Then
                 ProcessingState.PrimaryLayout.SelectedId3 = id
                 ProcessingState.PrimaryLayout.SelectedText3 = displayText
-                ServiceRegistry.GetSlot95().ApplySelection3()
+                ServiceRegistry.GetSlot95().RefreshNameLabel()
             End If
 
             Close()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144261204) + ex.Message.ToString(), 10000)
         Finally
-            ' EndSelection runs even when an Apply call throws. In that case the Close above is
+            ' ShowSummaryText runs even when one of these calls throws. In that case the Close above is
             ' skipped, and the calling handler's Finally closes the form instead.
-            ServiceRegistry.GetSlot95().EndSelection()
+            ServiceRegistry.GetSlot95().ShowSummaryText()
         End Try
     End Sub
 

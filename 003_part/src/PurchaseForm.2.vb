@@ -61,7 +61,7 @@ Partial Public NotInheritable Class PurchaseForm
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143079681)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
             GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143091841)), ItemsGridView, Nothing, String.Empty, False)
-            If Not CheckPosConnect() Then
+            If Not controlloVerificadatiOracle() Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143091932)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 DetailTabs.SelectedTabPage = DetailPageNotes
                 Exit Sub

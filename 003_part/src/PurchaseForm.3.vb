@@ -341,7 +341,7 @@ Partial Public NotInheritable Class PurchaseForm
 
     Private Sub OpenSecondaryViewer(ByVal sender As Object, ByVal e As EventArgs)
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143139387)) Then
-            Dim viewer As New MainForm4(1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, CStr(SecondaryViewerButton.Tag))
+            Dim viewer As New MainForm4(1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, CStr(FilterApplyButton.Tag))
             Me.AddOwnedForm(viewer) : viewer.Show()
         End If
     End Sub

@@ -192,7 +192,7 @@ Public Class RecordEditForm10
         End If
         DataAccess2.ExecuteScalarInTransaction(tallenna_muutokset, True)
       Else
-        tallenna_muutokset = CStr(DataAccess2.amhe(Me, muokkaaja_t, avainkentta, lomake_t, hallitsimet_List_t, avainarvo, Nothing, Nothing, String.Empty, False, String.Empty))
+        tallenna_muutokset = CStr(DataAccess2.BuildUpdateSql(Me, muokkaaja_t, avainkentta, lomake_t, hallitsimet_List_t, avainarvo, Nothing, Nothing, String.Empty, False, String.Empty))
         DataAccess2.ExecuteNonQueryTransacted(tallenna_muutokset)
       End If
     Catch

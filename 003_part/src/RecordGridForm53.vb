@@ -151,7 +151,7 @@ Public NotInheritable Class RecordGridForm53
             searchLookup.View.OptionsFind.AlwaysVisible = True
 
             ' init ita ang eng
-            GridHelper.BindLookUpEdit(combo, RemoteSync.LoadSortedTree("lingue", String.Empty), "Lingua", "lingue", "nome", False, 12)
+            GridHelper.BindRepositoryLookUpTable(combo, RemoteSync.LoadSortedTree("lingue", String.Empty), "Lingua", "lingue", "nome", False, 12)
             ErrorsGrid.RepositoryItems.Add(combo)
 
             GrigliaGridView.Columns("Lingua").ColumnEdit = combo
