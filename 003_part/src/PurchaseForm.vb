@@ -17,6 +17,106 @@ Partial Public NotInheritable Class PurchaseForm
     Dim _remaining As Integer
     Dim _currentUser As String
 
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ' No piece holds the designer's layout of this form: these are its declared controls, the
+    ' three pages in the tab control, the row menu on the grid and the rest in one scrolling panel.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.BuyButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.BuyProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.BuyCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.ItemsGrid = New DevExpress.XtraGrid.GridControl()
+        Me.ItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.RefreshButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.TotalLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RowContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.RowMenuEditItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RowMenuSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.RowMenuDeleteItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RowMenuRefreshItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DetailTabs = New DevExpress.XtraTab.XtraTabControl()
+        Me.DetailPageGeneral = New DevExpress.XtraTab.XtraTabPage()
+        Me.DetailPageNotes = New DevExpress.XtraTab.XtraTabPage()
+        Me.OptionsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.OptionsApplyButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.OptionsHintLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SummaryGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.SummaryTotalLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SummaryExportButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.FilterGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.FilterHintLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.FilterApplyButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.FilterActiveCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.ReportGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.ReportTitleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ReportPrintButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ReportTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.ReportNoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ReportSaveButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ReportSendButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonOne = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonTwo = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonThree = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonFour = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonFive = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonSix = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraCheckOne = New DevExpress.XtraEditors.CheckEdit()
+        Me.ExtraGroupOne = New DevExpress.XtraEditors.GroupControl()
+        Me.ExtraLabelOne = New DevExpress.XtraEditors.LabelControl()
+        Me.ExtraButtonSeven = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraGroupTwo = New DevExpress.XtraEditors.GroupControl()
+        Me.ExtraLabelTwo = New DevExpress.XtraEditors.LabelControl()
+        Me.ExtraButtonEight = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraTextOne = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraLabelThree = New DevExpress.XtraEditors.LabelControl()
+        Me.ExtraTextTwo = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraLabelFour = New DevExpress.XtraEditors.LabelControl()
+        Me.ExtraTextThree = New DevExpress.XtraEditors.TextEdit()
+        Me.ExtraLabelFive = New DevExpress.XtraEditors.LabelControl()
+        Me.ExtraCheckTwo = New DevExpress.XtraEditors.CheckEdit()
+        Me.ExtraButtonNine = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraButtonTen = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraCheckThree = New DevExpress.XtraEditors.CheckEdit()
+        Me.ExtraButtonEleven = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraCheckFour = New DevExpress.XtraEditors.CheckEdit()
+        Me.ExtraCheckFive = New DevExpress.XtraEditors.CheckEdit()
+        Me.ExtraButtonTwelve = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExtraGroupThree = New DevExpress.XtraEditors.GroupControl()
+        Me.rbFilterByItemSales = New DevExpress.XtraEditors.CheckEdit()
+        Me.StockFlagCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.MinimumBalanceEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.InfoLabel = New Label()
+        Me.PageSpinEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.ItemsGrid.MainView = Me.ItemsGridView
+        Me.RowContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RowMenuEditItem, Me.RowMenuSeparator, Me.RowMenuDeleteItem, Me.RowMenuRefreshItem})
+        Me.ItemsGrid.ContextMenuStrip = Me.RowContextMenu
+        Me.DetailTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.DetailPageGeneral, Me.DetailPageNotes, Me.ReportTabPage})
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.BuyButton, Me.BuyProgressBar, Me.CancelButton, Me.BuyCheckEdit, Me.ItemsGrid, Me.RefreshButton,
+            Me.CloseButton, Me.TotalLabel, Me.DetailTabs, Me.OptionsGroup, Me.OptionsApplyButton, Me.OptionsHintLabel,
+            Me.SummaryGroup, Me.SummaryTotalLabel, Me.SummaryExportButton, Me.FilterGroup, Me.FilterHintLabel, Me.FilterApplyButton,
+            Me.FilterActiveCheck, Me.ReportGroup, Me.ReportTitleLabel, Me.ReportPrintButton, Me.ReportNoteLabel, Me.ReportSaveButton,
+            Me.ReportSendButton, Me.ExtraButtonOne, Me.ExtraButtonTwo, Me.ExtraButtonThree, Me.ExtraButtonFour, Me.ExtraButtonFive,
+            Me.ExtraButtonSix, Me.ExtraCheckOne, Me.ExtraGroupOne, Me.ExtraLabelOne, Me.ExtraButtonSeven, Me.ExtraGroupTwo,
+            Me.ExtraLabelTwo, Me.ExtraButtonEight, Me.ExtraTextOne, Me.ExtraLabelThree, Me.ExtraTextTwo, Me.ExtraLabelFour,
+            Me.ExtraTextThree, Me.ExtraLabelFive, Me.ExtraCheckTwo, Me.ExtraButtonNine, Me.ExtraButtonTen, Me.ExtraCheckThree,
+            Me.ExtraButtonEleven, Me.ExtraCheckFour, Me.ExtraCheckFive, Me.ExtraButtonTwelve, Me.ExtraGroupThree, Me.rbFilterByItemSales,
+            Me.StockFlagCheck, Me.MinimumBalanceEdit, Me.InfoLabel, Me.PageSpinEdit})
+        Me.Controls.Add(layout)
+        AddHandler Me.ItemsGridView.CustomDrawRowIndicator, AddressOf Me.DrawRowNumber
+        AddHandler Me.ExtraCheckOne.CheckedChanged, AddressOf Me.ToggleCheckCaption
+    End Sub
+
     Private Sub ApriTestClientToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' The second argument is True here, and any error is shown as a ten-second alert.
