@@ -50,11 +50,11 @@ Partial Public NotInheritable Class ConfigurationForm3
             ' hidden. False shows the remove item and loads the existing records into the grid.
             If _allowMultiple Then
                 SecondBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144241714))
-                GetRemoveItem.Visible = False
+                RemoveItemButton.Visible = False
                 ResetInputs()
             Else
                 SecondBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
-                GetRemoveItem.Visible = True
+                RemoveItemButton.Visible = True
                 ' The value list is built from the schema fields and set before ReloadGrid runs.
                 _activeSelection = SqlClauseBuilder.BuildArrayValueList(_caption, _cachedEntry.Fields, True)
 

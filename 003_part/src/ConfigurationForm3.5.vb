@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ConfigurationForm3
                     SecondBarButton.Caption = Translate(CallerVerifier.GetString2(-1144204378))
                 End If
             Else
-                _lastFilter = CStr(DataAccess2.BuildSaveSql(Me, _caption, _dataSourceName, _cachedEntry, _controls, _pageIndex, Nothing, Nothing, String.Empty, False, String.Empty))
+                _lastFilter = CStr(DataAccess2.BuildUpdateSql(Me, _caption, _dataSourceName, _cachedEntry, _controls, _pageIndex, Nothing, Nothing, String.Empty, False, String.Empty))
                 DataAccess2.ExecuteNonQueryTransacted(_lastFilter)
                 If _currentPageKey.Length > 0 Then
                     DataAccess2.BindGridFromCode(_gridControl, _currentPageKey)
@@ -208,15 +208,15 @@ Partial Public NotInheritable Class ConfigurationForm3
     End Sub
     Private Sub ChooseFileDialog(sender As Object, e As EventArgs)
         Try
-            FileOpenDialog.Title = Translate(CallerVerifier.GetString2(-1144129316))
-            FileOpenDialog.InitialDirectory = CallerVerifier.GetString2(-1144055172)
-            FileOpenDialog.Filter = CallerVerifier.GetString2(-1144055222)
+            OpenFileDialog1.Title = Translate(CallerVerifier.GetString2(-1144129316))
+            OpenFileDialog1.InitialDirectory = CallerVerifier.GetString2(-1144055172)
+            OpenFileDialog1.Filter = CallerVerifier.GetString2(-1144055222)
             ' FilterIndex counts from 1, so 2 selects the second description and pattern pair in
             ' the filter string.
-            FileOpenDialog.FilterIndex = 2
+            OpenFileDialog1.FilterIndex = 2
             ' Cancelling the dialog leaves the current path in FilePathEdit untouched.
-            If FileOpenDialog.ShowDialog() = DialogResult.OK Then
-                FilePathEdit.Text = FileOpenDialog.FileName
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+                FilePathEdit.Text = OpenFileDialog1.FileName
             End If
         Catch
         End Try
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class ConfigurationForm3
         ' The two options are kept mutually exclusive: checking this one clears the other box.
         ' Unchecking it only disables this option's own group.
         If SearchOptionCheckBox.Checked Then
-            GetCheckEdit01.Checked = False
+            _checkSortDescending.Checked = False
             SearchGroup.Enabled = True
         Else
             SearchGroup.Enabled = False
@@ -234,11 +234,11 @@ Partial Public NotInheritable Class ConfigurationForm3
     Private Sub ToggleOptionB(sender As Object, e As EventArgs)
         ' This is the mirror of ToggleOptionA: checking this box clears SearchOptionCheckBox and
         ' enables only this option's group.
-        If GetCheckEdit01.Checked Then
+        If _checkSortDescending.Checked Then
             SearchOptionCheckBox.Checked = False
-            GetGroupControl01.Enabled = True
+            _groupFilterOptions.Enabled = True
         Else
-            GetGroupControl01.Enabled = False
+            _groupFilterOptions.Enabled = False
         End If
     End Sub
     Private Sub ApplyOptionState(sender As Object, e As EventArgs)
@@ -266,25 +266,25 @@ Partial Public NotInheritable Class ConfigurationForm3
         End Try
     End Sub
     Private Sub TrimNameText(sender As Object, e As EventArgs)
-        GetTextEdit22.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit22.Text)
+        _textRegion.Text = AppHelper.BrowseForFolderUntilValid(_textRegion.Text)
     End Sub
     Private Sub TrimCodeText(sender As Object, e As EventArgs)
         CodeTextEdit.Text = AppHelper.BrowseForFolderUntilValid(CodeTextEdit.Text)
     End Sub
     Private Sub TrimAddressText(sender As Object, e As EventArgs)
-        GetTextEdit20.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit20.Text)
+        _textToken.Text = AppHelper.BrowseForFolderUntilValid(_textToken.Text)
     End Sub
     Private Sub TrimPhoneText(sender As Object, e As EventArgs)
-        GetTextEdit18.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit18.Text)
+        _textUrl.Text = AppHelper.BrowseForFolderUntilValid(_textUrl.Text)
     End Sub
     Private Sub TrimEmailText(sender As Object, e As EventArgs)
         EmailTextEdit.Text = AppHelper.BrowseForFolderUntilValid(EmailTextEdit.Text)
     End Sub
     Private Sub TrimCityText(sender As Object, e As EventArgs)
-        GetTextEdit15.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit15.Text)
+        _textAlias.Text = AppHelper.BrowseForFolderUntilValid(_textAlias.Text)
     End Sub
     Private Sub TrimZipText(sender As Object, e As EventArgs)
-        GetTextEdit13.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit13.Text)
+        _textReplyTo.Text = AppHelper.BrowseForFolderUntilValid(_textReplyTo.Text)
     End Sub
     Private Sub ShowAboutMessage(sender As Object, e As EventArgs)
         Dim msg As String = Translate(CallerVerifier.GetString2(-1143365101)) & CallerVerifier.GetString2(-1144108132)
@@ -308,22 +308,22 @@ Partial Public NotInheritable Class ConfigurationForm3
         End Try
     End Sub
     Private Sub ClearNameText(sender As Object, e As EventArgs)
-        GetCommentEdit.Text = AppHelper.BrowseForExistingFile(GetCommentEdit.Text, False, String.Empty)
+        _commentEdit.Text = AppHelper.BrowseForExistingFile(_commentEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearCodeText(sender As Object, e As EventArgs)
-        GetDateEdit.Text = AppHelper.BrowseForExistingFile(GetDateEdit.Text, False, String.Empty)
+        _dateEdit.Text = AppHelper.BrowseForExistingFile(_dateEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearAddressText(sender As Object, e As EventArgs)
-        GetSizeEdit.Text = AppHelper.BrowseForExistingFile(GetSizeEdit.Text, False, String.Empty)
+        _sizeEdit.Text = AppHelper.BrowseForExistingFile(_sizeEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearPhoneText(sender As Object, e As EventArgs)
-        GetPathEdit.Text = AppHelper.BrowseForExistingFile(GetPathEdit.Text, False, String.Empty)
+        _pathEdit.Text = AppHelper.BrowseForExistingFile(_pathEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearEmailText(sender As Object, e As EventArgs)
-        GetDescriptionEdit.Text = AppHelper.BrowseForExistingFile(GetDescriptionEdit.Text, False, String.Empty)
+        _descriptionEdit.Text = AppHelper.BrowseForExistingFile(_descriptionEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearCityText(sender As Object, e As EventArgs)
-        GetCodeEdit.Text = AppHelper.BrowseForExistingFile(GetCodeEdit.Text, False, String.Empty)
+        _codeEdit.Text = AppHelper.BrowseForExistingFile(_codeEdit.Text, False, String.Empty)
     End Sub
     Private Sub OpenPreviewWindow(sender As Object, e As EventArgs)
         Try
@@ -349,15 +349,15 @@ Partial Public NotInheritable Class ConfigurationForm3
         AppHelper.OpenDirectoryOfFile(SearchTextEdit.Text)
     End Sub
     Private Sub ClearLastEditorText(sender As Object, e As EventArgs)
-        GetNameEdit.Text = AppHelper.BrowseForExistingFile(GetNameEdit.Text, False, String.Empty)
+        _nameEdit.Text = AppHelper.BrowseForExistingFile(_nameEdit.Text, False, String.Empty)
     End Sub
     Private Sub OpenPickerForm(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144877838)) Then
                 ' An EditValue that cannot be turned into an integer is sent to the picker as
                 ' "-1".
-                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(GetOwnerLookUp.EditValue, -1)
-                Dim picker As LookupSelectionForm = New LookupSelectionForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(selectedId), True, True, True, GetOwnerLookUp, Nothing)
+                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(OwnerLookUp.EditValue, -1)
+                Dim picker As LookupSelectionForm = New LookupSelectionForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(selectedId), True, True, True, OwnerLookUp, Nothing)
                 AddOwnedForm(picker)
                 picker.Show()
             End If
