@@ -11,49 +11,49 @@ Partial Public NotInheritable Class BatchEntryForm
             ' Checks stop at the first failure, so the user sees one message at a time, in this
             ' order.
             If Not GridHelper.ValidateSearchLookUpEdit(EmployeeId, String.Empty, False, False) Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn giám đốc ký!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn giám đốc ký!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             If Not GridHelper.ValidateSearchLookUpEdit(UserMaNv, String.Empty, False, False) Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn nhân viên lập!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn nhân viên lập!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             If Not GridHelper.ValidateSearchLookUpEdit(UserThucHien, String.Empty, False, False) Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn nhân viên thực hiện!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn nhân viên thực hiện!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             ' The department is kept in Tag, not EditValue. A Tag of 0 means none has been picked.
             If DepartmentId.Tag = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn phòng ban thực hiện!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn phòng ban thực hiện!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             If Not GridHelper.ValidateSearchLookUpEdit(DateBegin, String.Empty, False, False) Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn ngày bắt đầu!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn ngày bắt đầu!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             If Not GridHelper.ValidateSearchLookUpEdit(DateEnd, String.Empty, False, False) Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn ngày kết thúc!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn ngày kết thúc!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             ' A department without an active child folder is treated the same as no department.
             ' This also leaves _selectedId holding that folder after Check returns.
             _selectedId = DataAccess2.ExecuteScalarInt("SELECT FolderId FROM core_folder where ParentId =" & CLng(DepartmentId.Tag) & " and Status=1")
             If _selectedId = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn phòng ban thực hiện!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn phòng ban thực hiện!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             _selectedId = DataAccess2.ExecuteScalarInt("SELECT FolderId FROM core_folder where ParentId =" & CLng(DepartmentId.Tag) & " and Status=1")
             If _selectedId = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn phòng ban thực hiện!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Vui lòng chọn phòng ban thực hiện!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             ' A record with no material rows cannot be saved.
             If grvData.DataRowCount = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Bạn không thể lưu phiếu khi không có danh mục nguyên liệu!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Bạn không thể lưu phiếu khi không có danh mục nguyên liệu!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             If VatId.EditValue = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Bạn chưa chọn thuế suất thu nhập!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                XtraMessageBox.Show(TranslationModule.Translate("Bạn chưa chọn thuế suất thu nhập!"), TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             ' Only action modes 3 and 2 run the price check. Mode 3 warns and lets the user go on,
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class BatchEntryForm
             End If
             Return True
         Catch ex As Exception
-            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End Try
     End Function

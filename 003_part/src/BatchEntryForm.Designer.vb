@@ -839,6 +839,72 @@ Partial Public NotInheritable Class BatchEntryForm
         CType(Me.GridWersjeOpodatkowaniaView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.grdSPrice = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LinesGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.H_Ditta_codice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.fhes = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondAccountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.H_Ditta = New DevExpress.XtraEditors.TextEdit()
+        Me.SourceTagLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.grvData = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.DepartmentId = New DevExpress.XtraEditors.TextEdit()
+        Me.gridSPrice = New DevExpress.XtraGrid.GridControl()
+        Me.H_Data_Fine_Validita_Listini = New DevExpress.XtraEditors.LookUpEdit()
+        Me.H_Data_Inizio_Validita_Listini = New DevExpress.XtraEditors.LookUpEdit()
+        Me.H_Cliente_codice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.H_Destinazione_codice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GridControl2 = New DevExpress.XtraGrid.GridControl()
+        Me.Totale_Rigat = New DevExpress.XtraEditors.TextEdit()
+        Me.hescari = New DevExpress.XtraEditors.TextEdit()
+        Me.lenk = New DevExpress.XtraEditors.TextEdit()
+        Me.RateEditItem = New DevExpress.XtraEditors.TextEdit()
+        Me.EmployeeId = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.H_Destinazione = New DevExpress.XtraEditors.TextEdit()
+        Me.NumericUpDown1 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Riga_SconT = New DevExpress.XtraEditors.TextEdit()
+        Me.TotaleIva4 = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_TrasportoT = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_ImponibileT = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_SubttotaleT1 = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_Cust = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_Disc = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Riga_TrasportoT2 = New DevExpress.XtraEditors.TextEdit()
+        Me.TotaleRiga = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_ScontoT2 = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_SubttotaleT = New DevExpress.XtraEditors.TextEdit()
+        Me.TotaleRiga1 = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_TasRicT = New DevExpress.XtraEditors.TextEdit()
+        Me.Totale_DocumentoT = New DevExpress.XtraEditors.TextEdit()
+        Me.fhen = New DevExpress.XtraEditors.TextEdit()
+        Me.fhem = New DevExpress.XtraEditors.TextEdit()
+        Me.hesbor = New DevExpress.XtraEditors.TextEdit()
+        Me.hesalc = New DevExpress.XtraEditors.TextEdit()
+        Me.TotalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GrandTotalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PrintButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.PreviewButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.UserMaNv = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.UserThucHien = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.DateBegin = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.DateEnd = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.VatId = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_ContP = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_SPPrice = New DevExpress.XtraEditors.TextEdit()
+        Me.cboCom = New DevExpress.XtraEditors.TextEdit()
+        Me.gridSPrice.MainView = Me.grdSPrice
+        Me.GridControl2.MainView = Me.GridView2
+        Me.Controls.Add(DockedPanel(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.LinesGridView}, New DevExpress.XtraGrid.GridControl() With {.MainView = Me.grvData},
+            Me.H_Ditta_codice, Me.fhes, Me.SecondAccountEdit, Me.H_Ditta, Me.SourceTagLabel, Me.DepartmentId, Me.gridSPrice,
+            Me.H_Data_Fine_Validita_Listini, Me.H_Data_Inizio_Validita_Listini, Me.H_Cliente_codice, Me.H_Destinazione_codice, Me.GridControl2,
+            Me.Totale_Rigat, Me.hescari, Me.lenk, Me.RateEditItem, Me.EmployeeId, Me.H_Destinazione, Me.NumericUpDown1, Me.Riga_SconT, Me.TotaleIva4,
+            Me.Riga_TrasportoT, Me.Riga_ImponibileT, Me.Riga_SubttotaleT1, Me.ob_Cust, Me.ob_Disc, Me.Riga_TrasportoT2, Me.TotaleRiga, Me.Riga_ScontoT2,
+            Me.Riga_SubttotaleT, Me.TotaleRiga1, Me.Riga_TasRicT, Me.Totale_DocumentoT, Me.fhen, Me.fhem, Me.hesbor, Me.hesalc, Me.TotalEdit,
+            Me.GrandTotalEdit, Me.AmountEdit, Me.PrintButton, Me.PreviewButton, Me.UserMaNv, Me.UserThucHien, Me.DateBegin, Me.DateEnd, Me.VatId, Me.ob_ContP,
+            Me.ob_SPPrice, Me.cboCom))
     End Sub
 
 End Class

@@ -60,6 +60,7 @@ Partial Public NotInheritable Class BatchEntryForm
     Private _pageSize As Integer
     Private _lowerLimit As Decimal
     Private _taxRate As Decimal
+    Private _lastRecordNo As Integer
 
     ''' <summary>
     ''' Builds the designer controls. Every control field above stays Nothing until this runs.
