@@ -336,7 +336,7 @@ Public NotInheritable Class BrowseGridForm
     Private Sub bottoneNuovoModificaSulDB(ricaricaDopo As Boolean)
         Try
             Me.SaveRowsItem.Enabled = False
-            If GridHelper.SaveGridChanges(Me, MainView, tabella, Cmd, chiaveId, colonne, nomiColonne, ValoriPredefiniti, RigheEliminate, Nothing, Nothing, False) Then
+            If GridHelper.SaveGridChanges(Me, MainView, tabella, Cmd, chiaveId, colonne, nomiColonne, ValoriPredefiniti, ValoriAggiuntivi, RigheEliminate, Nothing, Nothing, False) Then
                 ' Una volta fatta la modifica ricarichiamo la tabella
                 If ricaricaDopo Then RicaricaGriglia()
             End If

@@ -28,10 +28,10 @@ Public NotInheritable Class ChartForm2
             FormLauncher.RestoreFormBounds(Me, 1024, 728)
             ChartExporter.FillExportFormatItems(DirectCast(categoryItem.Edit, RepositoryItemComboBox))
             ChartExporter.FillSeriesTypeItems(DirectCast(chartTypeItem.Edit, RepositoryItemComboBox))
-            categoryItem.EditValue = TranslationModule.Translate(ChartIcons(0))
+            categoryItem.EditValue = DirectCast(categoryItem.Edit, RepositoryItemComboBox).Items(0)
             ' Setting the view raises chartTypeItem_EditValueChanged, which builds the first
             ' chart, so the combo items must be filled before this.
-            chartTypeItem.EditValue = StrChartOrientation
+            chartTypeItem.EditValue = DirectCast(chartTypeItem.Edit, RepositoryItemComboBox).Items(0)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -51,7 +51,7 @@ Public NotInheritable Class ChartForm2
             currentChart.Series.Clear()
             Dim cSeries1 As New Series("srs-01", CType(ChartExporter.GetChartTypeIndex(CStr(chartTypeItem.EditValue)), ViewType))
             currentChart.Series.Add(cSeries1)
-            Dim MyTable As DataTable = DataAccess2.FillDataTable(SorguStr, CnStrRobot)
+            Dim MyTable As DataTable = DataAccess2.FillDataTable(SorguStr, String.Empty)
             If FlgMultiSeries Then
                 For Each dr As DataRow In MyTable.Rows
                     dr.BeginEdit()
@@ -67,10 +67,10 @@ Public NotInheritable Class ChartForm2
             End If
             cSeries1.DataSource = MyTable.DefaultView
             cSeries1.ArgumentScaleType = ScaleType.Qualitative
-            cSeries1.ArgumentDataMember = s_x
+            cSeries1.ArgumentDataMember = MyTable.Columns(0).ColumnName
             cSeries1.LabelsVisibility = DevExpress.Utils.DefaultBoolean.True
             cSeries1.ValueScaleType = ScaleType.Numerical
-            cSeries1.ValueDataMembers.AddRange(New String() {s_Sumwatt})
+            cSeries1.ValueDataMembers.AddRange(New String() {MyTable.Columns(MyTable.Columns.Count - 1).ColumnName})
 
             Dim grafikTipi = ChartExporter.GetChartTypeIndex(CStr(chartTypeItem.EditValue))
             ChartExporter.ChartGoruntuOzellikleri(grafikTipi, cSeries1, currentChart)
@@ -89,7 +89,7 @@ Public NotInheritable Class ChartForm2
         Catch ex As Exception
             ' The wait form is closed before the message box so it cannot cover the error.
             SplashScreenManager.CloseForm(False)
-            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(sHata), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(Text), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try

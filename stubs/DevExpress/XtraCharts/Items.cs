@@ -23,6 +23,8 @@ namespace DevExpress.XtraCharts.UI
     // Links the command items to the control they act on.
     public class ChartBarController : Component, ISupportInitialize
     {
+        public ChartBarController() { }
+        public ChartBarController(IContainer container) { container?.Add(this); }
         public List<BarItem> BarItems { get; } = new List<BarItem>();
         public Control Control { get; set; }
         public void BeginInit() { }
