@@ -331,7 +331,7 @@ Public NotInheritable Class EntryEditForm6
 
                 ' Both scripts run in one call. The form closes only if it reports success.
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().RefreshItemClick(Nothing, Nothing)
+                    If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
                     ' Closing right after a delete must not ask to save.
                     skipClosePrompt = True
                     isDirty = False
@@ -356,7 +356,7 @@ Public NotInheritable Class EntryEditForm6
                 ' Runs only after a successful save, with the date of the saved record.
                 LicenseManager.UpdateUsageDate(recordDateEdit.DateTime)
                 If ServiceRegistry.GetSlot25() IsNot Nothing Then
-                    ServiceRegistry.GetSlot25().ReloadItemClick(Nothing, Nothing)
+                    ServiceRegistry.GetSlot25().ReloadGridData(Nothing, Nothing)
                     ' The position is refreshed only when the slot-25 list was reloaded.
                     If sourceView IsNot Nothing Then UpdatePosition()
                 End If

@@ -61,10 +61,10 @@ Public Class ExportForm10
             End If
 
             If Not ServiceRegistry.GetSlot16() Is Nothing Then
-                ServiceRegistry.GetSlot16().loadCollection(Nothing, Nothing)
+                ServiceRegistry.GetSlot16().RefreshGridFilters(Nothing, Nothing)
             End If
             If Not ServiceRegistry.GetSlot93() Is Nothing Then
-                ServiceRegistry.GetSlot93().LoadPayReview(Nothing, Nothing)
+                ServiceRegistry.GetSlot93().refreshBarSubItems_ItemClick(Nothing, Nothing)
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(My.Resources.str3147), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -191,7 +191,7 @@ Public NotInheritable Class LengthClassForm
             If GridHelper.SaveModifiedGridRows(Me, MainView, tableName, fullTableName, keyColumn, columnLists, columnNames, defaultValues, deletedKeys, Nothing, Nothing, False) Then
                 If is_do_refresh Then
                     read_data()
-                    ServiceRegistry.GetSlot55().new_local_marketplace_data_created()
+                    ServiceRegistry.GetSlot55().RefreshRecordQuery()
                 End If
             End If
         Catch
@@ -267,7 +267,7 @@ Public NotInheritable Class LengthClassForm
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("not valid row"), 10000)
                 Exit Sub
             End If
-            Dim views = ServiceRegistry.GetSlot55().GridView1
+            Dim views = ServiceRegistry.GetSlot55().RecordGridView
             ' Commits any open edit in the target grid before new rows are appended to it.
             views.CloseEditor()
             views.UpdateCurrentRow()
@@ -298,7 +298,7 @@ Public NotInheritable Class LengthClassForm
     ''' </summary>
     Private Sub MainView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles MainView.FocusedRowChanged
         Try
-            ServiceRegistry.GetSlot66().set_local_marketplace_visual_products()
+            ServiceRegistry.GetSlot66().BuildQuery()
         Catch
         End Try
     End Sub
