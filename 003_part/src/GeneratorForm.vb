@@ -168,7 +168,7 @@ Public Class GeneratorForm
 
             Dim lstParametri As List(Of String) = New List(Of String)
             ' The whole form is saved as one update script.
-            lstParametri.Add(CStr(DataAccess2.BuildConfigSaveSql(Me, cConfigFileName, cStrSezioneConfig, rowSetup, lstControlsSetting, nViewRows, Nothing, Nothing, String.Empty, False, String.Empty)))
+            lstParametri.Add(CStr(DataAccess2.BuildUpdateSql(Me, cConfigFileName, cStrSezioneConfig, rowSetup, lstControlsSetting, nViewRows, Nothing, Nothing, String.Empty, False, String.Empty)))
 
             If DataAccess2.RunScriptsWithProgressAndSql(Me, lstParametri, 30, Nothing, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
 
