@@ -204,7 +204,7 @@ Public Class EntryEditForm
                 PostingService.UpdatePostingStatus(SuppId, 13)
                 ReportContext.PrintState.yqt(Me, VocId, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().aqtr(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     ' The form closes only when slot 91 exists. The slot 90 call below still runs
                     ' after the close.
                     Me.Close()

@@ -300,7 +300,7 @@ Public NotInheritable Class EntryForm
             NSimpleButton1.Enabled = False
             If Await SaveLineAsync() Then
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(LineAgId)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshButton_ItemClick(Nothing, Nothing)
+                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(LineAgId, 2)
                 ServiceRegistry.GetSlot90().SetMode(LineAgId)
                 Me.Close()

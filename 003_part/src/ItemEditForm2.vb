@@ -186,7 +186,7 @@ Public NotInheritable Class ItemEditForm2
                 ReportContext.PrintState.yqt(Me, newOrderId, False, True, True, True, True)
 
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().aqtr(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)

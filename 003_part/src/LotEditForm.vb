@@ -206,7 +206,7 @@ Public NotInheritable Class LotEditForm
                 PostingService.UpdatePostingStatus(recordId, 16)
                 ReportContext.PrintState.ShowPrintPreview(Me, newLoanId, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().NewButton_ItemClick(Nothing, Nothing)
+                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)
