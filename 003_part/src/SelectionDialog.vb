@@ -77,7 +77,7 @@ Public NotInheritable Class SelectionDialog
 
             ' The view refresh is skipped when nothing is registered in this slot.
             If ServiceRegistry.GetSlot87() IsNot Nothing Then
-                ServiceRegistry.GetSlot87().RefreshItem_ItemClick(Nothing, Nothing)
+                ServiceRegistry.GetSlot87().OnRefreshClick(Nothing, Nothing)
             End If
 
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144271394)), 5000)

@@ -212,9 +212,9 @@ Public NotInheritable Class SelectionForm
                         ' every other mode uses GetSlot08, so the codes go to the screen whose
                         ' total was shown.
                         If selectionMode = 1 Then
-                            ServiceRegistry.GetSlot33().AddPromoCode(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
+                            ServiceRegistry.GetSlot33().AddRow(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         Else
-                            ServiceRegistry.GetSlot08().AddPromoCode(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
+                            ServiceRegistry.GetSlot08().AddRowValues(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         End If
                     Loop
                 End If
@@ -225,9 +225,9 @@ Public NotInheritable Class SelectionForm
                 If ora.HasRows = True Then
                     Do While ora.Read
                         If selectionMode = 1 Then
-                            ServiceRegistry.GetSlot33().AddPromoCode(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
+                            ServiceRegistry.GetSlot33().AddRow(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         Else
-                            ServiceRegistry.GetSlot08().AddPromoCode(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
+                            ServiceRegistry.GetSlot08().AddRowValues(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         End If
                     Loop
                 End If

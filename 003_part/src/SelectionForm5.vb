@@ -381,9 +381,9 @@ Public NotInheritable Class SelectionForm5
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144310963)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            ' The form closes only after sendtobck returns. Errors are swallowed and leave the
+            ' The form closes only after ImportRowIds returns. Errors are swallowed and leave the
             ' form open.
-            ServiceRegistry.GetSlot08().sendtobck(box)
+            ServiceRegistry.GetSlot08().ImportRowIds(box)
             Me.Close()
         Catch
         End Try
@@ -430,7 +430,7 @@ Public NotInheritable Class SelectionForm5
             MainGridView.CloseEditor()
             Dim dr As DataRow = MainGridView.GetDataRow(MainGridView.FocusedRowHandle)
             box = dr("RecID")
-            ServiceRegistry.GetSlot08().sendtobck(box)
+            ServiceRegistry.GetSlot08().ImportRowIds(box)
         Catch
         End Try
     End Sub

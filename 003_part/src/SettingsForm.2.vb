@@ -78,6 +78,8 @@ Partial Public NotInheritable Class SettingsForm
     Friend WithEvents CityEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PostalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PostalGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents AttachmentPathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondContactEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PostalEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CountryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CountryEdit As DevExpress.XtraEditors.TextEdit

@@ -118,7 +118,7 @@ Partial Public NotInheritable Class SettingsForm
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142501287), CodeEdit.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142501174), StatusEdit.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142501157), ReferenceEdit.Text, Microsoft.Win32.RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142502136), PrefixEdit.Text, Microsoft.Win32.RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142502136), AttachmentPathEdit.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142501227), NotesEdit.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142501656), AmountEdit.Text, Microsoft.Win32.RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142502586), NameEdit.Text, Microsoft.Win32.RegistryValueKind.String)

@@ -42,7 +42,7 @@ Partial Public NotInheritable Class SettingsForm
             UserNameEdit().Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142152339), String.Empty))
             AutoStartCheck().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144252330), False))
             EnableCacheCheck().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142118970), False))
-            ExtraOptionCheck().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142053676), False))
+            EnableLoggingCheck().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142053676), False))
             ' The fallback value is a string from GetString2, so CDec must be able to convert it.
             ' Otherwise the load stops here.
             TimeoutSpin().Value = CDec(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142447694), CallerVerifier.GetString2(-1144099316)))

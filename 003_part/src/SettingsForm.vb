@@ -211,6 +211,8 @@ Partial Public NotInheritable Class SettingsForm
         Me.KeepAliveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.ShowTipsCheck = New DevExpress.XtraEditors.CheckEdit()
         Me._checkEnabled = New DevExpress.XtraEditors.CheckEdit()
+        Me.AttachmentPathEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondContactEdit = New DevExpress.XtraEditors.TextEdit()
         Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.FirstTabPage, Me.SecondTabPage})
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.Dock = System.Windows.Forms.DockStyle.Fill
@@ -220,7 +222,8 @@ Partial Public NotInheritable Class SettingsForm
             Me.CityEdit, Me.PostalEdit, Me.CountryEdit, Me.RegionEdit, Me.YearEdit, Me.QuantityEdit,
             Me.PriceEdit, Me.NoteEdit, Me.EndEdit, Me.UserNameEdit, Me.ThemeLookUp, Me.ServerNameEdit,
             Me.EnableLoggingCheck, Me.EnableCacheCheck, Me.AutoStartCheck, Me.TimeoutSpin, Me.RetrySpin, Me.ProxyCheck,
-            Me.PasswordEdit, Me.DatabaseEdit, Me.UseSslCheck, Me.KeepAliveCheck, Me.ShowTipsCheck, Me._checkEnabled})
+            Me.PasswordEdit, Me.DatabaseEdit, Me.UseSslCheck, Me.KeepAliveCheck, Me.ShowTipsCheck, Me._checkEnabled,
+            Me.AttachmentPathEdit, Me.SecondContactEdit})
         Me.Controls.Add(layout)
         Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
         Me.MainBarManager.DockControls.Add(Me.TopDock)

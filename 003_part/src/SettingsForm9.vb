@@ -6,6 +6,13 @@ Imports Microsoft.Win32
 Public NotInheritable Class SettingsForm9
 
     Dim anaKayit As RegistryKey
+    ' Texts not in the source hold their own names (ttysecurity is the command whose flag
+    ' allows the lookups). The connection string's end adds nothing, so the test connects with the
+    ' four boxes alone.
+    Const Aciklama_ayrac As String = "Aciklama_ayrac"
+    Const ftpTestSunucu As String = "ftpTestSunucu"
+    Const ttysecurity As String = "ttysecurity"
+    Const baglanti_metni_sonu As String = ""
     ''' <summary>
     ''' Hold the decrypted values loaded at form open. AyarlariKaydet uses their length to decide
     ''' which fields to send, then overwrites them with the encrypted box text.

@@ -368,10 +368,10 @@ Public NotInheritable Class VirtualKeyboardForm
             If Not Me.targetTextEdit Is Nothing Then
                 Me.targetTextEdit.Text = Me.DisplayBox.Text
                 If Me.refreshMode = 1 Then
-                    ServiceRegistry.GetSlot33().asrr()
+                    ServiceRegistry.GetSlot33().ProcessSearchInput()
                 End If
                 If Me.refreshMode = 2 Then
-                    ServiceRegistry.GetSlot33().asro()
+                    ServiceRegistry.GetSlot33().ProcessCurrentRow()
                 End If
             End If
             If Not Me.targetDateEdit Is Nothing Then
@@ -488,7 +488,7 @@ Public NotInheritable Class VirtualKeyboardForm
     ''' the target already holds the mirrored text and is not set back to the initial text.
     ''' </summary>
     Private Sub QwertyKeyboard(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = Keys.Escape Then
+        If e.KeyCode = System.Windows.Forms.Keys.Escape Then
             Me.Close()
         End If
     End Sub
