@@ -32,7 +32,7 @@ Partial Public Class AccountForm
 
 
             ' One PerformStep per record fills the bar exactly when the loop ends.
-            LoadProgress.Properties.Maximum = CInt(AdetTextEdit.EditValue)
+            LoadProgress.Properties.Maximum = CInt(AmountSpin.EditValue)
             Dim Baglan As New SqlConnection(_connectionString)
             Dim Komut As New SqlCommand
             If Baglan.State = ConnectionState.Closed Then Baglan.Open()
@@ -88,7 +88,7 @@ Partial Public Class AccountForm
 
             ' The upper bound is read once. Changing the field during DoEvents does not alter the
             ' count.
-            For i As Integer = 1 To AdetTextEdit.EditValue
+            For i As Integer = 1 To AmountSpin.EditValue
 
                 LoadProgress.PerformStep()
                 LoadProgress.Update()
@@ -128,7 +128,7 @@ Partial Public Class AccountForm
                 Sorgu = CallerVerifier.GetString2(-1142855950) & FISG.ToString & CallerVerifier.GetString2(-1144066343) & StokG.ToString & CallerVerifier.GetString2(-1144120393) & CategoryLookup.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(IsTrakyaBilgi) & CallerVerifier.GetString2(-1144016215) &
                     IIf(SIRANO = 0, "null", SIRANO.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144252568) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144354406) &
                     CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(EVRAKTURU) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(EVRAKNO) & CallerVerifier.GetString2(-1144016215) &
-                    IIf(SEVKIYATISNO = 0, "null", SEVKIYATISNO.ToString) & CallerVerifier.GetString2(-1144120393) & StatusLookup.EditValue & CallerVerifier.GetString2(-1144066343) & ARacBirimiLookUpEdit.EditValue & CallerVerifier.GetString2(-1144066343) & OwnerLookup.EditValue & CallerVerifier.GetString2(-1142856139) & CallerVerifier.GetString2(-1143114543)
+                    IIf(SEVKIYATISNO = 0, "null", SEVKIYATISNO.ToString) & CallerVerifier.GetString2(-1144120393) & StatusLookup.EditValue & CallerVerifier.GetString2(-1144066343) & RegionLookup.EditValue & CallerVerifier.GetString2(-1144066343) & OwnerLookup.EditValue & CallerVerifier.GetString2(-1142856139) & CallerVerifier.GetString2(-1143114543)
                 Komut.CommandText = Sorgu
                 Komut.ExecuteNonQuery()
 
@@ -141,7 +141,7 @@ Partial Public Class AccountForm
                 ' An identity of 0 or less stops the whole run at the message below.
                 If STOKR > 0 Then
                     ' The bound is inclusive, so a spin value of 3 inserts four lines per record.
-                    For j As Object = 0 To SpinEdit1.EditValue
+                    For j As Object = 0 To QuantitySpin.EditValue
                         EvrakG = AppHelper.GetRandomInRange(0, TableLoader.ProductTable.Rows.Count)
                         SatirR = TableLoader.ProductTable.AsEnumerable().ElementAtOrDefault(CInt(EvrakG))
                         ' ALT is the key column of the same randomly chosen row as SatirR.
@@ -296,11 +296,11 @@ Partial Public Class AccountForm
             ' The bar starts at 1 and is stepped before each iteration, matching a range of 1 to
             ' the requested count.
             LoadProgress.Properties.Minimum = 1
-            LoadProgress.Properties.Maximum = CInt(AdetTextEdit.EditValue)
+            LoadProgress.Properties.Maximum = CInt(AmountSpin.EditValue)
             LoadProgress.EditValue = 1
             LoadProgress.Update()
 
-            For i As Object = 1 To AdetTextEdit.EditValue
+            For i As Object = 1 To AmountSpin.EditValue
                 LoadProgress.PerformStep()
                 LoadProgress.Update()
                 Application.DoEvents()
@@ -318,7 +318,7 @@ Partial Public Class AccountForm
 
                 If SonAhrKayit = 0 Then
                     ' The same code is written into three columns of the new row.
-                    Sorgu = CallerVerifier.GetString2(-1142855747) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1142855874) & LoT & CallerVerifier.GetString2(-1144252568) & LoT & CallerVerifier.GetString2(-1144252568) & LoT & CallerVerifier.GetString2(-1144016215) & AHRCihazlarLookUpEdit.EditValue.ToString & CallerVerifier.GetString2(-1142855905)
+                    Sorgu = CallerVerifier.GetString2(-1142855747) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1142855874) & LoT & CallerVerifier.GetString2(-1144252568) & LoT & CallerVerifier.GetString2(-1144252568) & LoT & CallerVerifier.GetString2(-1144016215) & CopyFromLookup.EditValue.ToString & CallerVerifier.GetString2(-1142855905)
                     Komut.CommandText = Sorgu
                     Komut.ExecuteNonQuery()
 

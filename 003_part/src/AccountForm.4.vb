@@ -19,7 +19,7 @@ Partial Public NotInheritable Class AccountForm
             Dim batchId As Integer = -1
 
             LoadProgress.Properties.Minimum = 1
-            LoadProgress.Properties.Maximum = CInt(InvoiceCountEdit.EditValue)
+            LoadProgress.Properties.Maximum = CInt(AmountSpin.EditValue)
             LoadProgress.EditValue = 1
 
             LoadProgress.Update()
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class AccountForm
                 invoiceNo = 0
             End If
 
-            Dim sum1 As Integer = CInt(InvoiceCountEdit.EditValue)
+            Dim sum1 As Integer = CInt(AmountSpin.EditValue)
 
             Dim rowIndex As Long
             Dim drr As DataRow
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class AccountForm
                     AppHelper.EscapeQuotes(passtbao) & CallerVerifier.GetString2(-1144016215) &
                     IIf(idv = 0, CallerVerifier.GetString2(-1144224437), idv.ToString()) &
                     CallerVerifier.GetString2(-1144120393) & StatusLookup.EditValue &
-                    CallerVerifier.GetString2(-1144066343) & TypeLookup.EditValue &
+                    CallerVerifier.GetString2(-1144066343) & RegionLookup.EditValue &
                     CallerVerifier.GetString2(-1144066343) & OwnerLookup.EditValue &
                     CallerVerifier.GetString2(-1142856139) & CallerVerifier.GetString2(-1143114543)
 
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class AccountForm
                 Dim codexx As Integer = CInt(sqlcmd.ExecuteScalar)
 
                 If codexx > 0 Then
-                    For k As Object = 0 To LineCountEdit.EditValue Step 1
+                    For k As Object = 0 To QuantitySpin.EditValue Step 1
                         rowIndex = AppHelper.GetRandomInRange(0, TableLoader.ProductTable.Rows.Count)
                         drr = TableLoader.ProductTable.AsEnumerable().ElementAtOrDefault(CInt(rowIndex))
                         Dim lineCode As Integer = CInt(TableLoader.ProductTable.AsEnumerable().ElementAtOrDefault(CInt(rowIndex))(CallerVerifier.GetString2(-1144101327)))
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class AccountForm
 
             Try
                 sqlTran.Commit()
-                SalesReports.NotifyAndShowResult(_connectionString, batchId, CInt(TypeLookup.EditValue), LoadProgress, True, False)
+                SalesReports.NotifyAndShowResult(_connectionString, batchId, CInt(RegionLookup.EditValue), LoadProgress, True, False)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142856189)), 5000)
             Catch ex As Exception
                 sqlTran.Rollback()
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class AccountForm
     Private Sub OnConnectionChanged(aa As Object, Aw As EventArgs)
         Try
             _connectionString = DataAccess.ParseConnectionParts(NameTextBox.Text, CallerVerifier.GetString2(-1144028248))
-            LoadConnectionData()
+            LoadLookups()
         Catch ex As Exception
         End Try
     End Sub
@@ -323,7 +323,7 @@ Partial Public NotInheritable Class AccountForm
 
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142854631)), TranslationModule.Translate(CallerVerifier.GetString2(-1142513180)), MessageBoxButtons.YesNoCancel,
                                     MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                DataImportHelper.SyncDatabase(_filePath2, _accessCode, _period, ShowHiddenCheck.Checked, Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713)))), SummaryGridView, SaveProgress, True, False)
+                DataImportHelper.TransferRecords(_filePath2, _accessCode, _period, ShowHiddenCheck.Checked, Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713)))), SummaryGridView, SaveProgress, True, False)
             End If
         Catch ex As Exception
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AccountForm
     End Sub
 
     Private Sub OnCloseClicked(aa As Object, Aw As EventArgs)
-        InfoPanel.Visible = False
+        WaitPanel.Visible = False
     End Sub
 
     Private Sub OnCheckTextRefresh(aa As Object, Aw As EventArgs)

@@ -64,7 +64,7 @@ Partial Public NotInheritable Class AccountForm
 
             ' The button is disabled only after every check passes. The Finally re-enables it on
             ' all paths, including the early Returns above where it was never disabled.
-            SubmitButton.Enabled = False
+            CloseButton.Enabled = False
 
             ' Each part is followed by the same separator string. The opening parts and the
             ' closing part recur across the confirmations on this form.
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class AccountForm
                     ' Exceptions from the import are swallowed by the empty Catch, so they reach
                     ' neither the outer handler nor the user. The Finally hides WaitPanel on every
                     ' path.
-                    If DataImportHelper.ImportDataFiles(_filePath2, _accessCode, _period, DetailGridView, FooterProgress, True, True, NoteLabel, StatusLabel, password) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
+                    If DataImportHelper.ImportDataFiles(_filePath2, _accessCode, _period, DetailGridView, FooterProgress, True, True, NoteLabel, AmountLabel, password) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
                 Catch
                 Finally
                     WaitPanel.Visible = False
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class AccountForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142851843) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            SubmitButton.Enabled = True
+            CloseButton.Enabled = True
         End Try
     End Sub
 
@@ -128,11 +128,11 @@ Partial Public NotInheritable Class AccountForm
     End Sub
 
     Private Sub OnShowLogClick(sender As Object, e As EventArgs)
-        GridHelper.BindNoteColumn(LogGrid, LogGridView, False)
+        GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
     End Sub
 
     Private Sub OnShowHistoryClick(sender As Object, e As EventArgs)
-        GridHelper.ExportGridToFile(LogGridView, LogProgress, Nothing, True, String.Empty, False)
+        GridHelper.ExportGridToFile(ResultGridView, TaskProgress, Nothing, True, String.Empty, False)
     End Sub
 
     Public Sub OpenBrowserWindow()
@@ -277,7 +277,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            UploadButton.Enabled = False
+            FilterButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142852603)) & CallerVerifier.GetString2(-1144108132)
@@ -295,24 +295,24 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142850337) & ex.Message.ToString(), 10000)
         Finally
-            UploadButton.Enabled = True
+            FilterButton.Enabled = True
         End Try
     End Sub
 
     Private Function TryConnect(filePath As String, accessCode As String, period As Integer, showError As Boolean) As Boolean
         Dim affected As Integer
         Try
-            GridHelper.BindNoteColumn(LogGrid, LogGridView, False)
+            GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
             ' The period is appended as text, so period 7 gives the base statement followed by
             ' "7". affected is filled by the call and only chooses which log line is written.
             DataAccess.ExecuteNonQueryTransactionAt(CallerVerifier.GetString2(-1142850348) & CStr(period), accessCode, affected, 30)
-            If affected > 0 Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850434)), LogGridView, Nothing, String.Empty, True) Else GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850057)), LogGridView, Nothing, String.Empty, True)
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1144501138)), LogGridView, Nothing, String.Empty, True)
+            If affected > 0 Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850434)), ResultGridView, Nothing, String.Empty, True) Else GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850057)), ResultGridView, Nothing, String.Empty, True)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1144501138)), ResultGridView, Nothing, String.Empty, True)
             ' True means the statement ran without an exception, even when it affected no rows.
             ' False comes only from the Catch below.
             Return True
         Catch ex As Exception
-            GridHelper.AddTimestampedLogRow(ex.Message.ToString(), LogGridView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString(), ResultGridView, Nothing, String.Empty, False)
             If showError Then XtraMessageBox.Show(CallerVerifier.GetString2(-1142850228) & ex.Message.ToString())
             Return False
         End Try
@@ -384,7 +384,7 @@ Partial Public NotInheritable Class AccountForm
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144252330), False) = 0 Then firstOption = True Else firstOption = False
                     Dim secondOption As Boolean
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142053676), False) = 0 Then secondOption = True Else secondOption = False
-                    If DataImportHelper.SyncDatabaseWithOptions(_filePath2, _accessCode, _period, DataGridView, DetailProgress, True, False, firstOption, secondOption) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
+                    If DataImportHelper.SyncDatabase(_filePath2, _accessCode, _period, DataGridView, DetailProgress, True, False, firstOption, secondOption) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
                 Catch
                 End Try
             End If

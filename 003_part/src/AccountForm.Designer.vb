@@ -1402,6 +1402,12 @@ Partial Class AccountForm
         CType(Me.RegionLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CategoryLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NameTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SyncWithOptionsButton = New DevExpress.XtraEditors.SimpleButton() With {.Name = NameOf(SyncWithOptionsButton), .Text = NameOf(SyncWithOptionsButton), .Dock = System.Windows.Forms.DockStyle.Bottom}
+        Me.DownloadButton = New DevExpress.XtraEditors.SimpleButton() With {.Name = NameOf(DownloadButton), .Text = NameOf(DownloadButton), .Dock = System.Windows.Forms.DockStyle.Bottom}
+        Me.FirstTabPage.Controls.AddRange(New System.Windows.Forms.Control() {Me.SyncWithOptionsButton, Me.DownloadButton})
+        Me.SyncFilesButton = New DevExpress.XtraEditors.SimpleButton() With {.Name = NameOf(SyncFilesButton), .Text = NameOf(SyncFilesButton), .Dock = System.Windows.Forms.DockStyle.Bottom}
+        Me.ShowLocalFilesButton = New DevExpress.XtraEditors.SimpleButton() With {.Name = NameOf(ShowLocalFilesButton), .Text = NameOf(ShowLocalFilesButton), .Dock = System.Windows.Forms.DockStyle.Bottom}
+        Me.ThirdTabPage.Controls.AddRange(New System.Windows.Forms.Control() {Me.SyncFilesButton, Me.ShowLocalFilesButton})
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -36,6 +36,11 @@ Partial Public NotInheritable Class AccountForm
     Friend WithEvents LinkButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents RemoveImageButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents RestoreButton As DevExpress.XtraEditors.SimpleButton
+    ' The sync buttons the code enables and disables and no designer piece creates (created at the end of InitializeComponent).
+    Friend WithEvents SyncWithOptionsButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DownloadButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SyncFilesButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ShowLocalFilesButton As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
     ''' Class-level Dim fields are Private. The strings start as Nothing rather than an empty

@@ -17,6 +17,10 @@ Public NotInheritable Class AllocationForm2
     Dim vinculacionComision As Boolean
 
     Dim controlSesion As String
+    ' The column names the concepts query returns and the two parts of the concept type lookup:
+    ' their module is not in the source, each holds its own name.
+    Const f_precio As String = "f_precio", f_precio1 As String = "f_precio1", emp2 As String = "emp2", f_art As String = "f_art"
+    Const f_nombre As String = "f_nombre", f_nombre_completo As String = "f_nombre_completo", f_porc As String = "f_porc", c_p As String = "c_p"
 
     Dim cronvinculociones As Integer
     Public CurrencySymbol As String = "*"

@@ -23,11 +23,70 @@ Partial Public NotInheritable Class AllocationForm3
     Public idCursDetineri As Integer
     Public denCursDetineri As String
     Private anCurrentt As Short
+    ' The documents list OpenFocusedRowItem reads: no piece creates or fills it (not in the source).
+    Friend WithEvents DocumentsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+
+    ' RecordEditForm5 (slot 08), whose detail window this is (slot 22), names these members otherwise:
+    ' the balance and total editors UpdateBalance fills, the target's name, tab control and page,
+    ' the target key (TargetId) and the loads keyed on it.
+    Public SelectedRowHandle As Integer
+    Friend ReadOnly Property BalanceTextEdit As DevExpress.XtraEditors.TextEdit
+        Get
+            Return TextBox06
+        End Get
+    End Property
+    Friend ReadOnly Property TotalAmountTextEdit As DevExpress.XtraEditors.TextEdit
+        Get
+            Return TextBox04
+        End Get
+    End Property
+    Friend ReadOnly Property TypeNameTextEdit As DevExpress.XtraEditors.TextEdit
+        Get
+            Return TextBox11
+        End Get
+    End Property
+    Friend ReadOnly Property DetailTabControl As DevExpress.XtraTab.XtraTabControl
+        Get
+            Return TabControl01
+        End Get
+    End Property
+    Friend ReadOnly Property FirstTabPage As DevExpress.XtraTab.XtraTabPage
+        Get
+            Return TabPage03
+        End Get
+    End Property
+    Public Property SelectedItemId As Integer
+        Get
+            Return TargetId
+        End Get
+        Set(value As Integer)
+            TargetId = value
+        End Set
+    End Property
+    Public Sub LoadDetails()
+        LoadEditors()
+    End Sub
+    Public Sub LoadHistory()
+        LoadBatchGrid()
+    End Sub
+    ' Called after a price of the focused row changed: the target's totals are summed again.
+    Public Sub afgw()
+        LoadEditors()
+    End Sub
+    ' Called when the focused row is no target group: empties what LoadDetails and LoadHistory fill.
+    Public Sub ClearDetails()
+        TargetId = 0
+        TextBox11.Text = String.Empty
+        For Each edit As DevExpress.XtraEditors.BaseEdit In New DevExpress.XtraEditors.BaseEdit() {TextBox15, TextBox17, TextBox19, TextBox21, TextBox23, SpinBox25, SpinBox27}
+            edit.EditValue = Nothing
+        Next
+        Grid29.DataSource = Nothing
+    End Sub
 
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.GetSlot08().AllocationMenuItem.Checked = False
+            ServiceRegistry.GetSlot08().DetailViewCheckItem.Checked = False
         Catch ex As Exception
 
         End Try
@@ -36,7 +95,7 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub HideUnlessAllowed()
         Try
 
-            If Not MainMenuHelper.IsFeatureAllowed(211, CallerVerifier.GetString2(-1144247508)) Then GetTabPage57.Visible = False
+            If Not MainMenuHelper.IsFeatureAllowed(211, CallerVerifier.GetString2(-1144247508)) Then TabPage57.Visible = False
 
         Catch ex As Exception
 
@@ -47,12 +106,12 @@ Partial Public NotInheritable Class AllocationForm3
             ServiceRegistry.SetSlot22(Me)
             FormLauncher.RestoreFormBounds(Me, 533, 544)
 
-            GetTextBox21.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetSpinBox25.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox21.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            SpinBox25.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             anCurrentt = DataAccess2.GetByteByLookup(CallerVerifier.GetString2(-1142082361))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -64,8 +123,8 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Sub LoadDetailFields()
         Try
-            If ServiceRegistry.GetSlot08().CodeFilterEdit.Text.Length > 0 Then
-                Dim sqlCert As String = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958388), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722407) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958426), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722463) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958493), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143018658), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722479) & ServiceRegistry.GetSlot08().CodeFilterEdit.Text & CallerVerifier.GetString2(-1144100262)
+            If ServiceRegistry.GetSlot08().CodeTextEdit.Text.Length > 0 Then
+                Dim sqlCert As String = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958388), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722407) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958426), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722463) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958493), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143018658), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722479) & ServiceRegistry.GetSlot08().CodeTextEdit.Text & CallerVerifier.GetString2(-1144100262)
                 If DataAccess.IsDirty Then
                     Dim rezim As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlCert, True)
                     If rezim.HasRows Then
@@ -101,27 +160,27 @@ Partial Public NotInheritable Class AllocationForm3
     Public Sub LoadBatchGrid()
         Try
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790677) & TargetId.ToString & CallerVerifier.GetString2(-1144253922)
-            GetGrid29.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144853677)).Visible = False
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144123753)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144246832))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144126548)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144234618))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144212035)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143394968))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144010416)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144099913))
-            GetGridView30.OptionsView.ColumnAutoWidth = True
+            Grid29.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
+            GridView30.Columns(CallerVerifier.GetString2(-1144853677)).Visible = False
+            GridView30.Columns(CallerVerifier.GetString2(-1144123753)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144246832))
+            GridView30.Columns(CallerVerifier.GetString2(-1144126548)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144234618))
+            GridView30.Columns(CallerVerifier.GetString2(-1144212035)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143394968))
+            GridView30.Columns(CallerVerifier.GetString2(-1144010416)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144099913))
+            GridView30.OptionsView.ColumnAutoWidth = True
 
-            _columnTotal = GridHelper.SumGridColumnRounded(GetGridView30, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
-            GridHelper.AddFooterSummary(GetGridView30, CallerVerifier.GetString2(-1144010416), TranslationModule.Translate(CallerVerifier.GetString2(-1142790800)), 2)
+            _columnTotal = GridHelper.SumGridColumnRounded(GridView30, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
+            GridHelper.AddFooterSummary(GridView30, CallerVerifier.GetString2(-1144010416), TranslationModule.Translate(CallerVerifier.GetString2(-1142790800)), 2)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Function GetRateTypeLabel() As String
         Try
-            If ServiceRegistry.GetSlot08().PeriodType = 1 Then
+            If ServiceRegistry.GetSlot08().DocumentMode = 1 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
-            ElseIf ServiceRegistry.GetSlot08().PeriodType = 2 Then
+            ElseIf ServiceRegistry.GetSlot08().DocumentMode = 2 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823792))
-            ElseIf ServiceRegistry.GetSlot08().PeriodType = 3 Then
+            ElseIf ServiceRegistry.GetSlot08().DocumentMode = 3 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144232838))
             Else
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
@@ -132,30 +191,30 @@ Partial Public NotInheritable Class AllocationForm3
     End Function
     Public Sub LoadItemGrid()
         Try
-            If ServiceRegistry.GetSlot08().SelectedCode.Length > 0 Then
-                _currentCode = ServiceRegistry.GetSlot08().SelectedCode
+            If ServiceRegistry.GetSlot08().DocumentName.Length > 0 Then
+                _currentCode = ServiceRegistry.GetSlot08().DocumentName
             Else
                 _currentCode = CallerVerifier.GetString2(-1144232732)
             End If
             Dim dataCell As String = ExportHelper.CollectIdChain(CallerVerifier.GetString2(-1144197126), idCursDetineri)
             If dataCell.Length > 0 Then
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142722133) & _currentCode & CallerVerifier.GetString2(-1142722295) & _currentCode & CallerVerifier.GetString2(-1142722287) & dataCell & CallerVerifier.GetString2(-1143060296)
-                GetGrid32.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetRateTypeLabel()
-                GetGridView33.Columns(CallerVerifier.GetString2(-1142790215)).Caption = GetRateTypeLabel() & CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232585))
-                GetGridView33.OptionsView.ColumnAutoWidth = True
+                Grid32.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
+                GridView33.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+                GridView33.Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetRateTypeLabel()
+                GridView33.Columns(CallerVerifier.GetString2(-1142790215)).Caption = GetRateTypeLabel() & CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232585))
+                GridView33.OptionsView.ColumnAutoWidth = True
                 RecalculateAllRows()
-                GridHelper.FormatNumericColumnRight(GetGridView33, CallerVerifier.GetString2(-1144212035))
-                GridHelper.FormatNumericColumnRight(GetGridView33, CallerVerifier.GetString2(-1142790215))
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144246835)).Width = 55
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144250686)).Width = 170
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144212035)).Width = 50
-                GetGridView33.Columns(CallerVerifier.GetString2(-1142790215)).Width = 50
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144249026)).Width = 45
-                GetGridView33.Columns(CallerVerifier.GetString2(-1144211503)).Width = 100
+                GridHelper.FormatNumericColumnRight(GridView33, CallerVerifier.GetString2(-1144212035))
+                GridHelper.FormatNumericColumnRight(GridView33, CallerVerifier.GetString2(-1142790215))
+                GridView33.Columns(CallerVerifier.GetString2(-1144246835)).Width = 55
+                GridView33.Columns(CallerVerifier.GetString2(-1144250686)).Width = 170
+                GridView33.Columns(CallerVerifier.GetString2(-1144212035)).Width = 50
+                GridView33.Columns(CallerVerifier.GetString2(-1142790215)).Width = 50
+                GridView33.Columns(CallerVerifier.GetString2(-1144249026)).Width = 45
+                GridView33.Columns(CallerVerifier.GetString2(-1144211503)).Width = 100
             Else
-                GetGrid32.DataSource = Nothing
+                Grid32.DataSource = Nothing
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144508128) & ex.Message.ToString, 10000)
@@ -165,9 +224,9 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub RecalculateAllRows()
         Try
             Dim TotalUnitPrice As Decimal
-            For i As Integer = 0 To GetGridView33.DataRowCount - 1
-                TotalUnitPrice = ExportHelper.ReadDecimalForId(CInt(GetGridView33.GetRowCellValue(i, GetGridView33.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327)))))
-                GetGridView33.SetRowCellValue(i, GetGridView33.Columns(CallerVerifier.GetString2(-1144249026)), TotalUnitPrice)
+            For i As Integer = 0 To GridView33.DataRowCount - 1
+                TotalUnitPrice = ExportHelper.ReadDecimalForId(CInt(GridView33.GetRowCellValue(i, GridView33.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327)))))
+                GridView33.SetRowCellValue(i, GridView33.Columns(CallerVerifier.GetString2(-1144249026)), TotalUnitPrice)
                 RecalculateRow(i)
             Next
         Catch ex As Exception
@@ -184,25 +243,25 @@ Partial Public NotInheritable Class AllocationForm3
         Try
 
             accountId = 0
-            If GetGridView33.GetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144212035)), 0)
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1142790215)), 0)
+            If GridView33.GetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144212035)), 0)
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1142790215)), 0)
                 Exit Sub
             End If
-            itemCodsiruta = CInt(GetGridView33.GetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144101327))))
+            itemCodsiruta = CInt(GridView33.GetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144101327))))
             Dim cotaTVASyntheses As Decimal = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & itemCodsiruta.ToString & CallerVerifier.GetString2(-1144100262))
-            _currentCode = ServiceRegistry.GetSlot08().SelectedCode
+            _currentCode = ServiceRegistry.GetSlot08().DocumentName
 
-            If _currentCode.Length > 0 And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And ServiceRegistry.GetSlot08().CalculateBalances Then
-                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().AccountEdit, String.Empty, False, False) Then
-                    accountId = CInt(ServiceRegistry.GetSlot08().AccountEdit.EditValue)
+            If _currentCode.Length > 0 And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And ServiceRegistry.GetSlot08().ReadAmountsEnabled Then
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
+                    accountId = CInt(ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue)
                 Else
                     accountId = 0
                 End If
                 If DataAccess.IsDirty Then
-                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().ReferenceDateEdit.DateTime, CType(Nothing, SqlCommand), Nothing)
+                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().StartDateEdit.DateTime, CType(Nothing, SqlCommand), Nothing)
                 Else
-                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().ReferenceDateEdit.DateTime, CType(Nothing, OleDbCommand), Nothing)
+                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().StartDateEdit.DateTime, CType(Nothing, OleDbCommand), Nothing)
                 End If
             Else
                 unitAmount = 0
@@ -211,10 +270,10 @@ Partial Public NotInheritable Class AllocationForm3
 
             If _currentCode.Length > 0 And unitAmount = 0 And extraAmount = 0 Then
             ElseIf _currentCode.Length > 0 And (unitAmount > 0 Or extraAmount > 0) Then
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(unitAmount, FormLauncher.RoundingDigits))
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1142790215)), Math.Round(unitAmount + unitAmount * (1 + cotaTVASyntheses) / 100, FormLauncher.RoundingDigits))
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144123361)), extraAmount)
-                GetGridView33.SetRowCellValue(rowHandle, GetGridView33.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildReportSql(itemCodsiruta, accountId, FormLauncher.LineCount, ServiceRegistry.GetSlot08().IncludeDetails, ServiceRegistry.GetSlot08().ReferenceDateEdit.DateTime))
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(unitAmount, FormLauncher.RoundingDigits))
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1142790215)), Math.Round(unitAmount + unitAmount * (1 + cotaTVASyntheses) / 100, FormLauncher.RoundingDigits))
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144123361)), extraAmount)
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildReportSql(itemCodsiruta, accountId, FormLauncher.LineCount, ServiceRegistry.GetSlot08().KeepOriginalPrice, ServiceRegistry.GetSlot08().StartDateEdit.DateTime))
             End If
 
         Catch ex As Exception
@@ -228,8 +287,8 @@ Partial Public NotInheritable Class AllocationForm3
             LoadFocusedRow()
             If idCursDetineri = 0 Then Exit Sub
 
-            GetTextBox09.Text = denCursDetineri
-            GetTextBox04.EditValue = ExportHelper.ReadDecimalForId(idCursDetineri)
+            TextBox09.Text = denCursDetineri
+            TextBox04.EditValue = ExportHelper.ReadDecimalForId(idCursDetineri)
 
             UpdateBalance()
 
@@ -238,9 +297,9 @@ Partial Public NotInheritable Class AllocationForm3
             ConfigureGrid()
 
             If File.Exists(_imagePath) Then
-                GetPicture55.Image = System.Drawing.Image.FromFile(_imagePath)
+                Picture55.Image = System.Drawing.Image.FromFile(_imagePath)
             Else
-                GetPicture55.Image = Nothing
+                Picture55.Image = Nothing
             End If
 
 
@@ -253,7 +312,7 @@ Partial Public NotInheritable Class AllocationForm3
         Try
             Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
             If Not ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(rowPartHandler) Then
-                GetTextBox06.EditValue = GetTextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().SignFactor * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+                TextBox06.EditValue = TextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().DocumentSign * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch ex As Exception
         End Try
@@ -264,7 +323,7 @@ Partial Public NotInheritable Class AllocationForm3
 
             Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
 
-            If GetGridView30.IsGroupRow(rowPartHandler) Then
+            If GridView30.IsGroupRow(rowPartHandler) Then
                 idCursDetineri = 0
                 denCursDetineri = String.Empty
                 _imagePath = String.Empty
@@ -281,44 +340,44 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Function BuildRateFilter() As String
         If DataAccess.IsDirty Then
-            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142722004) & ServiceRegistry.GetSlot08().AccountEdit.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142722004) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
         Else
-            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142733766) & ServiceRegistry.GetSlot08().AccountEdit.EditValue & CallerVerifier.GetString2(-1144051193)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142733766) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193)
         End If
     End Function
 
     Public Sub RefreshDetails()
         Try
-            If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().AccountEdit, String.Empty, False, False) Then
-                _owner = ServiceRegistry.GetSlot08().AccountEdit.Text
-                GetGrid47.DataSource = DataAccess2.FillDataTable(BuildRateFilter(), CallerVerifier.GetString2(-1144099859))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144789137))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144113049))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144212385))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144368536))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144456678))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144046671))
-                GridHelper.FormatNumericColumnRight(GetGridView48, CallerVerifier.GetString2(-1144149300))
-                GridHelper.FormatNumericColumnRight(GetGridView48, CallerVerifier.GetString2(-1144149295))
-                GridHelper.FormatNumericColumnRight(GetGridView48, CallerVerifier.GetString2(-1144357670))
-                GetGridView48.OptionsView.ColumnAutoWidth = True
+            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
+                _owner = ServiceRegistry.GetSlot08().ProductSearchLookUp.Text
+                Grid47.DataSource = DataAccess2.FillDataTable(BuildRateFilter(), CallerVerifier.GetString2(-1144099859))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144789137))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144113049))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144212385))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144368536))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144456678))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144046671))
+                GridHelper.FormatNumericColumnRight(GridView48, CallerVerifier.GetString2(-1144149300))
+                GridHelper.FormatNumericColumnRight(GridView48, CallerVerifier.GetString2(-1144149295))
+                GridHelper.FormatNumericColumnRight(GridView48, CallerVerifier.GetString2(-1144357670))
+                GridView48.OptionsView.ColumnAutoWidth = True
                 LoadFocusedRow()
                 If idCursDetineri = 0 Then
-                    GetGroup37.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142729373))
-                    GetGrid38.DataSource = Nothing
+                    Group37.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142729373))
+                    Grid38.DataSource = Nothing
                 Else
-                    GetGroup37.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().AccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
-                    GetGrid38.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
-                    GetGridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-                    GridHelper.FormatAlternateNumericColumn(GetGridView39, CallerVerifier.GetString2(-1144234618))
-                    GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1144795576))
-                    GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1142462952))
-                    GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1143361819))
-                    GetGridView39.OptionsView.ColumnAutoWidth = True
+                    Group37.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
+                    Grid38.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
+                    GridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+                    GridHelper.FormatAlternateNumericColumn(GridView39, CallerVerifier.GetString2(-1144234618))
+                    GridHelper.FormatNumericColumnRight(GridView39, CallerVerifier.GetString2(-1144795576))
+                    GridHelper.FormatNumericColumnRight(GridView39, CallerVerifier.GetString2(-1142462952))
+                    GridHelper.FormatNumericColumnRight(GridView39, CallerVerifier.GetString2(-1143361819))
+                    GridView39.OptionsView.ColumnAutoWidth = True
                 End If
             Else
-                GetGrid47.DataSource = Nothing
+                Grid47.DataSource = Nothing
             End If
         Catch ex As Exception
         End Try

@@ -14,8 +14,8 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub OpenFocusedRowItem(sender As Object, e As EventArgs)
         Try
             ' Only a non-null document name is parsed; a null cell opens nothing.
-            If GetDocumentsGridView().GetRowCellValue(GetDocumentsGridView().FocusedRowHandle, GetDocumentsGridView().Columns("documentName")) IsNot DBNull.Value Then
-                DataAccess.ControlTypeName = CStr(GetDocumentsGridView().GetRowCellValue(GetDocumentsGridView().FocusedRowHandle, GetDocumentsGridView().Columns("documentName")))
+            If DocumentsGridView.GetRowCellValue(DocumentsGridView.FocusedRowHandle, DocumentsGridView.Columns("documentName")) IsNot DBNull.Value Then
+                DataAccess.ControlTypeName = CStr(DocumentsGridView.GetRowCellValue(DocumentsGridView.FocusedRowHandle, DocumentsGridView.Columns("documentName")))
                 ' Takes the integer between the first and last dot, e.g. "x.42.y" gives 42. With
                 ' fewer than two dots, Substring throws and the empty Catch leaves the form
                 ' unchanged.
@@ -43,9 +43,9 @@ Partial Public NotInheritable Class AllocationForm3
             DataAccess.AddDecimalColumn(dt, CallerVerifier.GetString2(-1142728112), True, String.Empty, 0D, -1)
             DataAccess.AddDecimalColumn(dt, CallerVerifier.GetString2(-1144236728), True, String.Empty, 0D, -1)
 
-            Dim gv As GridView = ServiceRegistry.GetSlot08().GetItemsGridView()
+            Dim gv As GridView = ServiceRegistry.GetSlot08().ItemsGridView
             Dim savik As Decimal
-            Dim costCol As GridColumn = ServiceRegistry.GetSlot08().GetItemsGridView().Columns(CallerVerifier.GetString2(-1144126548))
+            Dim costCol As GridColumn = ServiceRegistry.GetSlot08().ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))
             savik = 0D
             Dim fakt As Decimal
             fakt = 0D
@@ -83,21 +83,21 @@ Partial Public NotInheritable Class AllocationForm3
 
             ' Captions and formats are set after binding because the grid columns come from the
             ' bound table.
-            GetGridView72().Columns("id").Visible = False
-            GetGridView72().Columns(CallerVerifier.GetString2(-1142728044)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142728143))
-            GetGridView72().Columns(CallerVerifier.GetString2(-1144236728)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142727686))
+            RowGrid.Columns("id").Visible = False
+            RowGrid.Columns(CallerVerifier.GetString2(-1142728044)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142728143))
+            RowGrid.Columns(CallerVerifier.GetString2(-1144236728)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1142727686))
 
-            GridHelper.FormatAlternateNumericColumn(GetGridView72(), "savikaina")
-            GridHelper.FormatNumericColumnDecimals(GetGridView72(), "sk", FormLauncher.QuantityPrecision)
-            GridHelper.FormatNumericColumnDecimals(GetGridView72(), "fakt", FormLauncher.QuantityPrecision)
-            GridHelper.FormatNumericColumnDecimals(GetGridView72(), CallerVerifier.GetString2(-1142728044), 2)
-            GridHelper.FormatNumericColumnDecimals(GetGridView72(), CallerVerifier.GetString2(-1142728075), 2)
-            GridHelper.FormatNumericColumnDecimals(GetGridView72(), CallerVerifier.GetString2(-1142728112), 2)
-            GridHelper.FormatNumericColumnDecimals(GetGridView72(), CallerVerifier.GetString2(-1144236728), 2)
-            GetGridView72().OptionsView.ColumnAutoWidth = True
+            GridHelper.FormatAlternateNumericColumn(RowGrid, "savikaina")
+            GridHelper.FormatNumericColumnDecimals(RowGrid, "sk", FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(RowGrid, "fakt", FormLauncher.QuantityPrecision)
+            GridHelper.FormatNumericColumnDecimals(RowGrid, CallerVerifier.GetString2(-1142728044), 2)
+            GridHelper.FormatNumericColumnDecimals(RowGrid, CallerVerifier.GetString2(-1142728075), 2)
+            GridHelper.FormatNumericColumnDecimals(RowGrid, CallerVerifier.GetString2(-1142728112), 2)
+            GridHelper.FormatNumericColumnDecimals(RowGrid, CallerVerifier.GetString2(-1144236728), 2)
+            RowGrid.OptionsView.ColumnAutoWidth = True
 
             TextBox63.EditValue = fakt
-            GetCostTextBox().EditValue = savik
+            TextBox66.EditValue = savik
             TextBox67.EditValue = fakt - savik
             ' FormatPercent multiplies by 100: difference 20 over cost 100 shows "20.0%", one
             ' decimal against the rows' two.
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Sub OnPrintPreviewClick(sender As Object, e As EventArgs)
         Try
-            GetGridView72().ShowPrintPreview()
+            RowGrid.ShowPrintPreview()
         Catch
         End Try
     End Sub

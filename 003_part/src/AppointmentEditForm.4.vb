@@ -171,7 +171,7 @@ Partial Public NotInheritable Class AppointmentEditForm
     End Sub
     Private Sub SaveAppointments(closeAfterSave As Boolean)
         Try
-            If FormLauncher.ReadOnlyMode = 0 Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144204114)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
+            If FormLauncher.TotalPages = 0 Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144204114)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
             If Not MainMenuHelper.IsFeatureAllowed(93, CallerVerifier.GetString2(-1144247524)) Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(93) + CallerVerifier.GetString2(-1144108132) + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
             ProductGridView.CloseEditor()
             If ProductGridView.UpdateCurrentRow() Then
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class AppointmentEditForm
                 End If
             Next
             description = String.Empty
-            description += String.Format(CallerVerifier.GetString2(-1144121885), OwnerLookup.Text, bnDate2.Text)
+            description += String.Format(CallerVerifier.GetString2(-1144121885), OwnerLookup.Text, EndDateEdit.Text)
             If GridHelper.ValidateSearchLookUpEdit(CustomerLookup, String.Empty, False, False) Then description = description + CallerVerifier.GetString2(-1144118488) + CustomerLookup.Text
             _scripts.Clear()
             CollectRowScripts()

@@ -113,7 +113,7 @@ Partial Class AppointmentEditForm
 
     Private Sub TypeLookup_EditValueChanged(sender As Object, e As EventArgs)
         Try
-            If GridHelper.ValidateSearchLookUpEdit(TypeLookup, String.Empty, False, False) Then
+            If GridHelper.ValidateLookUpEdit(TypeLookup, String.Empty, False, False) Then
                 ' A valid type loads its status with a scalar query keyed by the type value. Any
                 ' other value clears the status to DBNull.
                 StatusLookup.EditValue = DataAccess2.ExecuteScalarNullable(CallerVerifier.GetString2(-1144209511) & TypeLookup.EditValue)

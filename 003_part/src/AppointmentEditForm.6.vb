@@ -60,7 +60,7 @@ Partial Public NotInheritable Class AppointmentEditForm
 
                     ' The price cells are filled from this stock row in both branches. HppBelum
                     ' holds the percentage that the recalculation branches below apply.
-                    MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("HppBelum"), LookupStockValue(CInt(stockId.ToString)))
+                    MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("HppBelum"), GetRecordTotal(CInt(stockId.ToString)))
                     MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hpbeli"), DataAccess2.ExecuteScalarFloat("select ifnull(HPP,0) from tb_stok_barang where idstok=" + stockId.ToString + ""))
                     MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hpmodal"), DataAccess2.ExecuteScalarFloat("select ifnull(HargaBeli,0) from tb_stok_barang where idstok=" + stockId.ToString + ""))
                     MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hpjl"), DataAccess2.ExecuteScalarFloat("select ifnull(HargaJual,0) from tb_stok_barang where idstok=" + stockId.ToString + ""))
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class AppointmentEditForm
                 ' the user is expected to enter.
                 MainGridView.FocusedColumn = MainGridView.Columns("Qty")
             ElseIf ((e.Column.Name = "colpespn") Or (e.Column.Name = "potspn")) Then
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "discpercn" Then
                 ' Each price is grossed up by the row percentage. For example, 10000 with 11
                 ' percent gives 10000 + 10000 * 11 / 100 = 11100.
@@ -107,7 +107,7 @@ Partial Public NotInheritable Class AppointmentEditForm
 
                 _isFilterActive = True
                 MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hppend"), _amount)
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "hppend" Then
                 ' Editing this price refreshes its grossed-up counterpart with the same formula.
                 _percent = AppHelper.ParseRoundedDecimal(MainGridView.GetRowCellValue(e.RowHandle, MainGridView.Columns("HppBelum")), 8)
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class AppointmentEditForm
 
                 _isFilterActive = True
                 MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("AvgHPP"), _amount)
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "hpbeli" Then
                 ' This reverses the gross-up. For example, 11100 with 11 percent gives 11100 /
                 ' 1.11 = 10000. With a percentage of -100 the divisor is zero, and the Catch below
@@ -124,26 +124,26 @@ Partial Public NotInheritable Class AppointmentEditForm
                 _amount = AppHelper.ParseRoundedDecimal(e.Value, 8) / (1 + _percent / 100)
                 _isFilterActive = True
                 MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hpbeli"), _amount)
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "ppnpercnt" Then
                 _percent = AppHelper.ParseRoundedDecimal(MainGridView.GetRowCellValue(e.RowHandle, MainGridView.Columns("HppBelum")), 8)
                 _amount = AppHelper.ParseRoundedDecimal(e.Value, 8) + (AppHelper.ParseRoundedDecimal(e.Value, 8) * (_percent / 100))
                 _isFilterActive = True
                 MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hpm"), _amount)
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "PPNitem" Then
                 ' This is the same reverse calculation, written into hpmodal.
                 _percent = AppHelper.ParseRoundedDecimal(MainGridView.GetRowCellValue(e.RowHandle, MainGridView.Columns("HppBelum")), 8)
                 _amount = AppHelper.ParseRoundedDecimal(e.Value, 8) / (1 + _percent / 100)
                 _isFilterActive = True
                 MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hpmodal"), _amount)
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "toppn" Then
                 _percent = AppHelper.ParseRoundedDecimal(MainGridView.GetRowCellValue(e.RowHandle, MainGridView.Columns("HppBelum")), 8)
                 _amount = AppHelper.ParseRoundedDecimal(e.Value, 8) + (AppHelper.ParseRoundedDecimal(e.Value, 8) * (_percent / 100))
                 _isFilterActive = True
                 MainGridView.SetRowCellValue(e.RowHandle, MainGridView.Columns("hppend"), _amount)
-                RecalculateTotals()
+                RecalculateFocusedRow()
             ElseIf e.Column.Name = "" Then
                 If AppHelper.IsNullOrEmptyValue(MainGridView.GetRowCellValue(e.RowHandle, MainGridView.Columns("idpegJob"))) Then
                     MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(""), DBNull.Value)
@@ -181,9 +181,9 @@ Partial Public NotInheritable Class AppointmentEditForm
             MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("timelastUpdate"), Now)
             ' Each header value is copied only if its lookup passes validation. Otherwise that
             ' cell stays empty and is left to row validation.
-            If GridHelper.ValidateSearchLookUpEdit(OwnerLookup, "", False, False) Then MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("gudangid"), Convert.ToInt32(OwnerLookup.EditValue))
+            If GridHelper.ValidateLookUpEdit(OwnerLookup, "", False, False) Then MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("gudangid"), Convert.ToInt32(OwnerLookup.EditValue))
             If GridHelper.ValidateSearchLookUpEdit(SupplierLookup, "", False, False) Then MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("supplierid"), Convert.ToInt32(SupplierLookup.EditValue))
-            If GridHelper.ValidateSearchLookUpEdit(TypeLookup, "", False, False) Then MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("idpegJob"), Convert.ToInt32(TypeLookup.EditValue))
+            If GridHelper.ValidateLookUpEdit(TypeLookup, "", False, False) Then MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("idpegJob"), Convert.ToInt32(TypeLookup.EditValue))
         Catch
         End Try
     End Sub

@@ -2,6 +2,13 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
 Public NotInheritable Class AttributeGroupForm
+    ' RecordGridForm28, the child window (slot 55), reads this form's grid view as GridView.
+    Friend ReadOnly Property GridView As DevExpress.XtraGrid.Views.Grid.GridView
+        Get
+            Return MainGridView
+        End Get
+    End Property
+
     Private strConnect As String = "attribute_group"
     Private Model1 As ProcessingState.ColumnLists = Nothing
 
@@ -312,7 +319,7 @@ Public NotInheritable Class AttributeGroupForm
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Aizpildiet banku kontu!"), 10000)
                 Exit Sub
             End If
-            Dim tmp_MainView_GridView As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot55().GetGridView()
+            Dim tmp_MainView_GridView As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot55().RecordGridView
             ' Commit any edit still open in the child grid first, so it is not mixed into the rows
             ' appended below.
             tmp_MainView_GridView.CloseEditor()
