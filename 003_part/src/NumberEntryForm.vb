@@ -4,6 +4,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class NumberEntryForm
 
     Public InitialValue As Integer
+    ' The currency whose stored divisor QuotientForm loads (0: none, nothing sets it).
+    Public SelectedId As Integer
     Private customerName As String
     Private operationMode As Integer
     Private targetEdit As TextEdit

@@ -35,7 +35,7 @@ Public Class QuotientForm
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Try
             ' This is the last quotient computed by refresh, not one read fresh from the edits.
-            ServiceRegistry.GetSlot89().RateEdit.EditValue = ekg_ADU
+            ServiceRegistry.GetSlot89().TextEdit6.EditValue = ekg_ADU
             Me.Close()
 
         Catch ex As Exception

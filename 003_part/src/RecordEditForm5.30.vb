@@ -65,7 +65,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     LoadTotals()
 
                     If ServiceRegistry.GetSlot12() IsNot Nothing Then
-                        ServiceRegistry.GetSlot12().ButtonAgrupar_ItemClick(Nothing, Nothing)
+                        ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
                         If GridView06 IsNot Nothing Then UpdateRowCaptions()
                     End If
                     If _invoiceCode.Length > 0 Then
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         ExportHelper.LogSessionFlag(False)
                         ExportHelper.LogSessionState(False)
                     End If
-                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().ButtonAgrupar_ItemClick(Nothing, Nothing)
+                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
                     Flag05 = True
                     _isDirty = False
                     Close()

@@ -141,7 +141,7 @@ Public NotInheritable Class RecordUploadForm
 
                 Next
 
-                If Not ServiceRegistry.GetSlot12() Is Nothing Then ServiceRegistry.GetSlot12().Refresh_ItemClick(Nothing, Nothing)
+                If Not ServiceRegistry.GetSlot12() Is Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
                 Me.Refresh()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("ENVIO FINALIZADO"), 5000)
             Catch ex As Exception

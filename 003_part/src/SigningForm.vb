@@ -71,7 +71,7 @@ Public NotInheritable Class SigningForm
         Try
             If StatusLookup.EditValue = 1 Then
                 If Await DataImporter.ProcessAsync(MarkEdit.Text, True, True) Then
-                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().agjj(Nothing, Nothing)
+                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
                 End If
             Else
                 GridHelper.ShowTimedAlert("", 10000)
