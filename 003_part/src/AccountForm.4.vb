@@ -323,7 +323,7 @@ Partial Public NotInheritable Class AccountForm
 
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142854631)), TranslationModule.Translate(CallerVerifier.GetString2(-1142513180)), MessageBoxButtons.YesNoCancel,
                                     MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                DataImportHelper.SyncDatabase(_filePath2, _accessCode, _period, ShowHiddenCheck.Checked, Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713)))), SummaryGridView, SaveProgress, True, False)
+                DataImportHelper.TransferRecords(_filePath2, _accessCode, _period, ShowHiddenCheck.Checked, Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713)))), SummaryGridView, SaveProgress, True, False)
             End If
         Catch ex As Exception
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)

@@ -106,6 +106,22 @@ Public NotInheritable Class ChartExporter
         chart.PaletteName = "Pastel Kit"
     End Sub
 
+    ''' <summary>
+    ''' The series style for a chart of the given type, under the names the chart forms use. Every
+    ''' type gets the same labels and palette.
+    ''' </summary>
+    Public Shared Sub ApplySeriesStyle(ByVal chartType As Integer, ByVal series As DevExpress.XtraCharts.Series, ByVal chart As DevExpress.XtraCharts.ChartControl)
+        ApplySeriesStyle(series, chart)
+    End Sub
+
+    Public Shared Sub ChartGoruntuOzellikleri(ByVal chartType As Integer, ByVal series As DevExpress.XtraCharts.Series, ByVal chart As DevExpress.XtraCharts.ChartControl)
+        ApplySeriesStyle(series, chart)
+    End Sub
+
+    Public Shared Sub FormatChartControl(ByVal chartType As Integer, ByVal series As DevExpress.XtraCharts.Series, ByVal chart As DevExpress.XtraCharts.ChartControl)
+        ApplySeriesStyle(series, chart)
+    End Sub
+
     Public Shared Sub ExportChart(ByVal chart As DevExpress.XtraCharts.ChartControl, ByVal format As String, ByVal usePrintingSystem As Boolean)
 
         Try

@@ -68,6 +68,11 @@ Partial Public NotInheritable Class DataAccess
     Return ExecuteScalarInt(sql_command, ConnectToSql, Time_Out)
   End Function
 
+  ' The same read on an existing connection (ConnectionString3), which some callers pass instead.
+  Public Shared Function ExecuteScalarToInt16FromConnString(ByVal sql_command As String, ByVal ConnectToSql As SqlConnection, ByVal Time_Out As Integer) As Int32
+    Return QueryIntOnConnection(sql_command, ConnectToSql, Time_Out)
+  End Function
+
   Public Shared Function ExecuteScalarToByteFromConnString(ByVal sql_command As String, ByVal ConnectToSql As String, ByVal Time_Out As Integer) As Byte
     Dim con As New SqlClient.SqlConnection(ConnectToSql)
     Dim com As New SqlCommand(sql_command, con)

@@ -51,9 +51,18 @@ Partial Public NotInheritable Class DataAccess
     Public Shared BaseUrl As String
     Public Shared BaseFolder As String = String.Empty
     Public Shared SelectCommand As String
-    Public Shared ConnectionString3 As String
     Public Shared Yes2 As String
     Public Shared No2 As String
+
+    ''' <summary>
+    ''' The main connection (Connection) under the name some forms use when they run a statement or
+    ''' reopen it before a fill.
+    ''' </summary>
+    Public Shared ReadOnly Property ConnectionString3 As SqlConnection
+        Get
+            Return Connection
+        End Get
+    End Property
 
     ''' <summary>
     ''' The settings key under the name some forms use.

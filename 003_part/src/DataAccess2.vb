@@ -27,6 +27,9 @@ Public NotInheritable Class DataAccess2
     Public Shared ReaderCacheThree As OleDbDataReader
     Public Shared ExtraConnectionString As String
     Public Shared ExtraValue As String
+    ' The name of the table the margin report fills. Its text is not in the source, so it holds its
+    ' own name.
+    Public Shared cnk As String = "cnk"
 
     Public Shared Sub SetControlsEnabled(ByVal enabled As Boolean)
         Try
@@ -2808,6 +2811,25 @@ Public NotInheritable Class DataAccess2
 
     Private Shared Function NumericLiteral(ByVal value As Object) As String
         Return Convert.ToDecimal(value).ToString(System.Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' The record save statement (BuildUpdateSql) under the names some editors use.
+    ''' </summary>
+    Public Shared Function BuildConfigSaveSql(ByVal form As XtraForm, ByVal tableName As String, ByVal keyField As String, ByVal columns As ProcessingState.ColumnLists, ByVal controls As List(Of Control), ByVal keyValue As Integer, ByVal oldValues As List(Of String), ByVal newValues As List(Of String), ByVal nullableFields As String, ByVal valuesOnly As Boolean, ByVal dateTimeFields As String) As Object
+        Return BuildUpdateSql(form, tableName, keyField, columns, controls, keyValue, oldValues, newValues, nullableFields, valuesOnly, dateTimeFields)
+    End Function
+
+    Public Shared Function BuildEditSql(ByVal form As XtraForm, ByVal tableName As String, ByVal keyField As String, ByVal columns As ProcessingState.ColumnLists, ByVal controls As List(Of Control), ByVal keyValue As Integer, ByVal oldValues As List(Of String), ByVal newValues As List(Of String), ByVal nullableFields As String, ByVal valuesOnly As Boolean, ByVal dateTimeFields As String) As Object
+        Return BuildUpdateSql(form, tableName, keyField, columns, controls, keyValue, oldValues, newValues, nullableFields, valuesOnly, dateTimeFields)
+    End Function
+
+    Public Shared Function BuildInsertSql(ByVal form As XtraForm, ByVal tableName As String, ByVal keyField As String, ByVal columns As ProcessingState.ColumnLists, ByVal controls As List(Of Control), ByVal keyValue As Integer, ByVal oldValues As List(Of String), ByVal newValues As List(Of String), ByVal nullableFields As String, ByVal valuesOnly As Boolean, ByVal dateTimeFields As String) As Object
+        Return BuildUpdateSql(form, tableName, keyField, columns, controls, keyValue, oldValues, newValues, nullableFields, valuesOnly, dateTimeFields)
+    End Function
+
+    Public Shared Function amhe(ByVal form As XtraForm, ByVal tableName As String, ByVal keyField As String, ByVal columns As ProcessingState.ColumnLists, ByVal controls As List(Of Control), ByVal keyValue As Integer, ByVal oldValues As List(Of String), ByVal newValues As List(Of String), ByVal nullableFields As String, ByVal valuesOnly As Boolean, ByVal dateTimeFields As String) As Object
+        Return BuildUpdateSql(form, tableName, keyField, columns, controls, keyValue, oldValues, newValues, nullableFields, valuesOnly, dateTimeFields)
     End Function
 
     Public Shared Function BuildUpdateSql(ByVal form As XtraForm, ByVal tableName As String, ByVal keyField As String, ByVal columns As ProcessingState.ColumnLists, ByVal controls As List(Of Control), ByVal keyValue As Integer, ByVal oldValues As List(Of String), ByVal newValues As List(Of String), ByVal nullableFields As String, ByVal valuesOnly As Boolean, ByVal dateTimeFields As String) As Object

@@ -298,7 +298,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' Finds the first occurrence of startMarker and the first endMarker after it. For example,
     ''' "a[x]b" with "[" and "]" gives "x". Any miss returns an empty string, never Nothing.
     ''' </summary>
-    Private Function ExtractBetween(html As String, startMarker As String, endMarker As String) As String
+    Friend Shared Function ExtractBetween(html As String, startMarker As String, endMarker As String) As String
         Try
             Dim startIndex As Integer = html.IndexOf(startMarker)
             If startIndex = -1 Then
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' Turns entities such as &amp;amp; into their characters after the value has been cut out of
     ''' the page.
     ''' </summary>
-    Private Function DecodeHtml(text As String) As String
+    Private Shared Function DecodeHtml(text As String) As String
         Return WebUtility.HtmlDecode(text)
     End Function
 
@@ -458,7 +458,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' Returns Nothing when no record row exists or on any error. showMessages only decides whether
     ''' a message box is shown.
     ''' </summary>
-    Public Function LoadRecordDataSet(recordId As Integer, showMessages As Boolean, mode As Byte) As DataSet
+    Public Shared Function LoadRecordDataSet(recordId As Integer, showMessages As Boolean, mode As Byte) As DataSet
         Dim ds_ARS As New DataSet
         Try
             ' IsDirty chooses between the SQL Server and the OleDb connection. Both paths fill the
@@ -509,7 +509,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
     End Function
 
-    Public Function BuildRecordQuery(recordId As Integer) As String
+    Public Shared Function BuildRecordQuery(recordId As Integer) As String
         ' Building the query also stores it in the shared LastReportPath, replacing any path left
         ' by the preview handlers.
         AppHelper.LastReportPath = String.Format(CallerVerifier.GetString2(-1144472855), recordId)

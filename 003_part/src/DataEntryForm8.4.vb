@@ -16,7 +16,7 @@ Partial Public NotInheritable Class DataEntryForm8
         Try
             If ValidateInput() Then
                 Dim CarrierIntegrationOrderContract As New CustomerContact
-                Dim CarrierIntegrationAddressContract As New PostalAddress
+                Dim CarrierIntegrationAddressContract As New PaymentGateway2.PostalAddress
                 Dim CarrierIntegrationCustomerNotificationContract As New CustomerNotification
                 CarrierIntegrationCustomerNotificationContract.sendSms = CheckEdit2.Checked
                 CarrierIntegrationOrderContract.name = TextEdit1.Text
@@ -51,12 +51,12 @@ Partial Public NotInheritable Class DataEntryForm8
                     GridView1.CloseEditor()
                     If GridView1.UpdateCurrentRow Then
                         'Add Boxes
-                        CarrierIntegrationContract.packages = New List(Of LineItem)
+                        CarrierIntegrationContract.packages = New List(Of PaymentGateway2.LineItem)
 
                         ' Each grid data row becomes one package, so an empty grid sends an empty
                         ' list.
                         For i As Integer = 0 To GridView1.DataRowCount - 1
-                            Dim CarrierIntegrationBoxContract As New LineItem
+                            Dim CarrierIntegrationBoxContract As New PaymentGateway2.LineItem
                             CarrierIntegrationBoxContract.weightInGram = GridView1.GetRowCellValue(i, CallerVerifier.GetString2(-1144172130))
                             CarrierIntegrationBoxContract.dimensions = New Dimensions
                             CarrierIntegrationBoxContract.dimensions.widthInCm = GridView1.GetRowCellValue(i, CallerVerifier.GetString2(-1144172189))

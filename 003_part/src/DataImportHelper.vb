@@ -28,6 +28,35 @@ Partial Public NotInheritable Class DataImportHelper
     End Function
 
     ''' <summary>
+    ''' Whether this database is a branch that syncs with the central one (IsSyncConfigured), under
+    ''' the names the editors use when they turn editing off for a synced branch.
+    ''' </summary>
+    Public Shared Function IsReadOnlyMode() As Boolean
+        Return IsSyncConfigured()
+    End Function
+
+    Public Shared Function IsReadOnlyUser() As Boolean
+        Return IsSyncConfigured()
+    End Function
+
+    Public Shared Function IsSyncRunning() As Boolean
+        Return IsSyncConfigured()
+    End Function
+
+    Public Shared Function IsSyncActive() As Boolean
+        Return IsSyncConfigured()
+    End Function
+
+    Public Shared Function GetSyncState() As Boolean
+        Return IsSyncConfigured()
+    End Function
+
+    ''' <summary>The name the account form uses for SyncBranchToCentral.</summary>
+    Public Shared Function SyncDatabaseWithOptions(ByVal sourceConnectionString As String, ByVal targetConnectionString As String, ByVal branchNumber As Integer, ByVal logGrid As GridView, ByVal progressBar As ProgressBarControl, ByVal confirmBeforeSave As Boolean, ByVal showMessages As Boolean, ByVal syncInfo As Boolean, ByVal syncUnits As Boolean) As Boolean
+        Return SyncBranchToCentral(sourceConnectionString, targetConnectionString, branchNumber, logGrid, progressBar, confirmBeforeSave, showMessages, syncInfo, syncUnits)
+    End Function
+
+    ''' <summary>
     ''' Reads the rows for ikaId from the main connection and exports each one through ExportHelper,
     ''' logging success or failure per row. Returns False only when an exception escapes.
     ''' </summary>

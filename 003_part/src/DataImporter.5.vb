@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Partial Module DataImporter
     Private _lastStatusMessage As String
 
-    Public Function FilterDataSet2(ByVal ds As DataSet, ByVal orderstatus As String, ByVal postcode As String, ByVal paytype As Integer, ByVal shipcode As Integer, pb As ProgressBarControl, makloose As Boolean, ByVal prod As Boolean) As DataSet
+    Public Function FilterDataSet(ByVal ds As DataSet, ByVal orderstatus As String, ByVal postcode As String, ByVal paytype As Integer, ByVal shipcode As Integer, pb As ProgressBarControl, makloose As Boolean, ByVal prod As Boolean) As DataSet
         Try
 
             ' When none of the filters is active, ds is returned unchanged and the progress bar is
@@ -303,7 +303,7 @@ Partial Module DataImporter
     End Function
 
     Private Function CreateSummaryTable(ByVal element As XElement, ByVal nameValue As String, ByVal keyValue As String, ByVal lookupId As Integer) As DataTable
-        ' This table takes the same name that FilterDataSet2 looks up as the order table.
+        ' This table takes the same name that FilterDataSet looks up as the order table.
         Dim summaryTable As New DataTable(CallerVerifier.GetString2(-1144103012))
         Try
             summaryTable.Columns.Add(CallerVerifier.GetString2(-1144049294), GetType(String))

@@ -112,38 +112,65 @@ Partial Module DataImporter
     End Function
 
     ''' <summary>
-    ''' Loads a record's header table and the company settings table, from SQL Server or from the
-    ''' local file as DataAccess.IsDirty chooses. Returns Nothing when the record has no row or on
-    ''' any error; showMessages decides whether a message box says so.
+    ''' A record's header table and the company settings table: the load of DataBrowserForm
+    ''' (LoadRecordDataSet), which the invoice export shares.
     ''' </summary>
     Public Function LoadReportDataSet(recordId As Integer, showMessages As Boolean, mode As Byte) As DataSet
-        Dim data As New DataSet
-        Try
-            AppHelper.LastReportPath = String.Format(CallerVerifier.GetString2(-1144472855), recordId)
-            If DataAccess.IsDirty Then
-                DataAccess.ReopenConnection(DataAccess.Connection)
-                Dim adapter As New SqlClient.SqlDataAdapter(AppHelper.LastReportPath, DataAccess.Connection)
-                adapter.Fill(data, CallerVerifier.GetString2(-1144459750))
-                adapter.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
-                adapter.Fill(data, CallerVerifier.GetString2(-1144106252))
-            Else
-                DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim adapter As New OleDb.OleDbDataAdapter(AppHelper.LastReportPath, DataAccess2.ConnectionString)
-                adapter.Fill(data, CallerVerifier.GetString2(-1144459750))
-                adapter.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
-                adapter.Fill(data, CallerVerifier.GetString2(-1144106252))
-            End If
-            If data.Tables(CallerVerifier.GetString2(-1144459750)).Rows.Count = 0 Then
-                If showMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1144473566), CallerVerifier.GetString2(-1144043329), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return Nothing
-            End If
-            DataAccess.FillNullColumnsWithDefaults(data.Tables(CallerVerifier.GetString2(-1144459750)).Rows(0), False)
-            DataAccess.FillNullColumnsWithDefaults(data.Tables(CallerVerifier.GetString2(-1144106252)).Rows(0), False)
-            Return data
-        Catch ex As Exception
-            If showMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1144042514) & ex.Message.ToString, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return Nothing
-        End Try
+        Return DataBrowserForm.LoadRecordDataSet(recordId, showMessages, mode)
+    End Function
+
+    ''' <summary>
+    ''' The text between two markers (DataBrowserForm.ExtractBetween), under the names the forms
+    ''' use.
+    ''' </summary>
+    Public Function ExtractBetween(ByVal text As String, ByVal startMarker As String, ByVal endMarker As String) As String
+        Return DataBrowserForm.ExtractBetween(text, startMarker, endMarker)
+    End Function
+
+    Public Function JoinValues(ByVal text As String, ByVal startMarker As String, ByVal endMarker As String) As String
+        Return DataBrowserForm.ExtractBetween(text, startMarker, endMarker)
+    End Function
+
+    ''' <summary>
+    ''' The record's registration: it sends the record the way the check does (SubmitFormAsync).
+    ''' </summary>
+    Public Function ValidateAsync(ByVal RecordNumber As Integer, ByVal PrimaryValue As String, ByVal SaveToFolder As Boolean, ByVal ShowProgress As Boolean, ByVal PreviewBox As MemoEdit, ByVal OutputBox As MemoEdit, ByVal SendToServer As Boolean) As Task(Of Boolean)
+        Return SubmitFormAsync(RecordNumber, PrimaryValue, SaveToFolder, ShowProgress, PreviewBox, OutputBox, SendToServer)
+    End Function
+
+    ''' <summary>
+    ''' Stand-ins for the document manager and help that these menu items open, an outside program
+    ''' that can't be had here: they open nothing.
+    ''' </summary>
+    Public Sub ShowNoteForm(ByVal code As String, ByVal recordKey As String)
+    End Sub
+
+    Public Sub ShowDetailForm(ByVal code As String, ByVal recordKey As String)
+    End Sub
+
+    Public Sub ShowReport(ByVal owner As XtraForm)
+    End Sub
+
+    Public Sub ShowReportPreview(ByVal owner As XtraForm)
+    End Sub
+
+    ''' <summary>
+    ''' Steps whose code is not in the source: the start-up string load, the tables of the report
+    ''' windows (empty) and the automatic link filter (none, so the list keeps its own filter).
+    ''' </summary>
+    Public Sub LoadStrings()
+    End Sub
+
+    Public Function GetReportTable() As DataTable
+        Return New DataTable()
+    End Function
+
+    Public Function GetLookupTable() As DataTable
+        Return New DataTable()
+    End Function
+
+    Public Function BuildAutoFilter(ByVal plateNumber As String, ByVal ownerName As String, ByVal isCustomer As Boolean, ByVal fieldName As String) As String
+        Return String.Empty
     End Function
 
     ''' <summary>

@@ -300,10 +300,10 @@ Partial Public NotInheritable Class DataSetLoader
                         If ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1144102554)) = String.Empty And ResultSet.Tables(CallerVerifier.GetString2(-1143037913)).Rows(0)(CallerVerifier.GetString2(-1144405611)) > 0 Then ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1144102554)) = CallerVerifier.GetString2(-1143965139)
                         ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964762)) = ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1144102554))
                         ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964793)) = ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964793))
-                        ' GetPurposeTitle receives the column converted with CInt, while
-                        ' GetTypeTitle receives the raw value of the same column.
-                        ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964818)) = ReportContext.DispatchDataLoader.GetPurposeTitle(CInt(ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964809))))
-                        ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964838)) = ReportContext.DispatchDataLoader.GetTypeTitle(ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964809)))
+                        ' GetTypeDescription receives the column converted with CInt, while
+                        ' GetTypeCaption receives the raw value of the same column.
+                        ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964818)) = ReportContext.DispatchDataLoader.GetTypeDescription(CInt(ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964809))))
+                        ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964838)) = ReportContext.DispatchDataLoader.GetTypeCaption(ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964809)))
                         ' This tests the value just copied at 241. An empty value writes a fixed
                         ' text into one column; otherwise the current time, formatted, goes into
                         ' another.
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class DataSetLoader
                         ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964640)) = Options.dispatchTime
                         ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964665)) = AppHelper.ToStringOrEmpty(Options.otherMovePurposeTitle)
                         ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964176)) = AppHelper.ToStringOrEmpty(Options.otherReceivingNotePurposeTitle)
-                        ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964225)) = ReportContext.DispatchDataLoader.GetPurposeTitle(Options.receivingNotePurpose)
+                        ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964225)) = ReportContext.DispatchDataLoader.GetReceivingPurposeText(Options.receivingNotePurpose)
                         ' IIf evaluates both string arguments every time and returns Object. The
                         ' flag only selects which of the two values is stored.
                         ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143964352)) = IIf(Options.nonObligatedRecipient, CallerVerifier.GetString2(-1143198774), CallerVerifier.GetString2(-1143198779))
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class DataSetLoader
                     ' Runs after every field above has been set, because it receives the finished
                     ' row. Any exception from it is discarded without an alert, so the
                     ' AcceptChanges below still runs.
-                    Await ReportContext.DispatchDataLoader.LoadDispatchDataAsync(ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0))
+                    Await ReportContext.DispatchDataLoader.DispatchRowRefresh(ResultSet.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0))
                 Catch DisposeError As Exception
                 End Try
                 ' Commits every edit since the last AcceptChanges, including the type-1 sender

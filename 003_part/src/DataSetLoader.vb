@@ -341,6 +341,47 @@ Partial Public NotInheritable Class DataSetLoader
 
 #Region "Select"
 
+    ''' <summary>
+    ''' The queries of the record's tables. Their SQL is not in the source: each is empty, so a load
+    ''' stops at its first fill and reports that the record could not be loaded.
+    ''' </summary>
+    Private Shared Function WrapIndexLabel(recordId As Integer) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildSummaryTable(orderId As Integer, recordId As Integer) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildSignedLink(recordId As Integer) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildSignedFooter(recordId As Integer) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildSignedHeader(recordId As Integer) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildSignedRequest(partyId As Object, addressId As Object) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildDetailReport(detailId As Object) As String
+        Return String.Empty
+    End Function
+
+    Private Shared Function BuildFrame(detailId As Object) As String
+        Return String.Empty
+    End Function
+
+    ''' <summary>The record's data set (LoadDataSet) for the callers that await it.</summary>
+    Private Shared Function LoadFormDataSetAsync(owner As XtraForm, documentId As Integer, showErrors As Boolean) As Task(Of DataSet)
+        Return Task.FromResult(LoadDataSet(documentId, showErrors))
+    End Function
+
 
 #Region "Select"
 

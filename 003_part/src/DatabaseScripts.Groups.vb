@@ -87,4 +87,54 @@ Partial Module DatabaseScripts
     Public Sub AddExtendedSetupStatements(ByRef scripts As List(Of String))
     End Sub
 
+    ' The clean-up form's statement groups; their SQL is not in the source either.
+    Public Sub FillAddendaScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillTaxTransferScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillReceivableScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillRestaurantOrderScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillSupportRequestScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillPosLogScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillPaymentComplementScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillTicketLogScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillCatalogProductScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillCommentSummaryScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillLegacySatScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillScanScripts(ByRef scripts As List(Of String))
+    End Sub
+    Public Sub FillDistributionScripts(ByRef scripts As List(Of String))
+    End Sub
+
+    ''' <summary>
+    ''' The file copy's two steps: make sure the destination's folder exists, then copy the source
+    ''' file there (overwriting only when asked). Each reports failure as False.
+    ''' </summary>
+    Public Function TryCreateFolder(ByVal destinationFile As String) As Boolean
+        Try
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(destinationFile))
+            Return True
+        Catch
+            Return False
+        End Try
+    End Function
+
+    Public Function CopyEntries(ByVal destinationFile As String, ByVal sourceFile As String, ByVal overwrite As Boolean) As Boolean
+        Try
+            IO.File.Copy(sourceFile, destinationFile, overwrite)
+            Return True
+        Catch
+            Return False
+        End Try
+    End Function
+
 End Module

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ExportHelper
     ''' searches the cached TableLoader tables; otherwise it queries the database, through command
     ''' if one is given or a new reader if not. message collects a readable summary of each step.
     ''' </summary>
-    Public Shared Sub FindArticleByBarcode(ByVal barcode As String, ByVal priceColumn As String, ByVal valueLabel As String, ByRef articleId As Integer, ByRef taxId As Integer, ByRef productName As String, ByRef articleName As String, Optional ByRef quantity As Decimal = 1, Optional ByRef price As Decimal = 0, Optional ByRef secondPrice As Decimal = 0, Optional ByRef message As String = "", Optional ByVal showMessages As Boolean = False, Optional ByVal extraFlag As Boolean = False, Optional ByRef wholesalePrice As Decimal = 0, Optional ByRef valueFromBarcode As Boolean = False, Optional ByRef quantityFromBarcode As Boolean = False, Optional ByRef classCode As String = "", Optional ByRef classFound As Boolean = False, Optional ByVal searchClasses As Boolean = False, Optional ByRef foundByBarcode As Boolean = False, Optional ByVal command As OleDb.OleDbCommand = Nothing, Optional ByVal logView As DevExpress.XtraGrid.Views.Grid.GridView = Nothing, Optional ByVal showAlert As Boolean = False, Optional ByRef packageName As String = "", Optional ByRef skuId As Decimal = 0, Optional ByRef portValue As Integer = 0, Optional ByRef groupId As Integer = 0, Optional ByRef packaging As Decimal = 0, Optional ByRef areaId As Integer = 0, Optional ByRef setId As Integer = 0, Optional ByRef isService As Boolean = False, Optional ByRef warningId As Integer = 0, Optional ByRef warningText As String = "", Optional ByRef stockState As Integer = 0, Optional ByRef brandId As Integer = 0, Optional ByRef additionalPrice As Decimal = 0)
+    Public Shared Sub GetMaterialInfo(ByVal barcode As String, ByVal priceColumn As String, ByVal valueLabel As String, ByRef articleId As Integer, ByRef taxId As Integer, ByRef productName As String, ByRef articleName As String, Optional ByRef quantity As Decimal = 1, Optional ByRef price As Decimal = 0, Optional ByRef secondPrice As Decimal = 0, Optional ByRef message As String = "", Optional ByVal showMessages As Boolean = False, Optional ByVal extraFlag As Boolean = False, Optional ByRef wholesalePrice As Decimal = 0, Optional ByRef valueFromBarcode As Boolean = False, Optional ByRef quantityFromBarcode As Boolean = False, Optional ByRef classCode As String = "", Optional ByRef classFound As Boolean = False, Optional ByVal searchClasses As Boolean = False, Optional ByRef foundByBarcode As Boolean = False, Optional ByVal command As OleDb.OleDbCommand = Nothing, Optional ByVal logView As DevExpress.XtraGrid.Views.Grid.GridView = Nothing, Optional ByVal showAlert As Boolean = False, Optional ByRef packageName As String = "", Optional ByRef skuId As Decimal = 0, Optional ByRef portValue As Integer = 0, Optional ByRef groupId As Integer = 0, Optional ByRef packaging As Decimal = 0, Optional ByRef areaId As Integer = 0, Optional ByRef setId As Integer = 0, Optional ByRef isService As Boolean = False, Optional ByRef warningId As Integer = 0, Optional ByRef warningText As String = "", Optional ByRef stockState As Integer = 0, Optional ByRef brandId As Integer = 0, Optional ByRef additionalPrice As Decimal = 0)
         Try
             Dim reader As OleDb.OleDbDataReader
             Dim searchCode As String = String.Empty
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class ExportHelper
                         End If
                     Else
 
-                        If GetCachedValue() IsNot Nothing And showMessages Then
+                        If CachedValue IsNot Nothing And showMessages Then
                             GridHelper.AddLogRow("Pretraga klase: " & articleId, logView, Nothing, String.Empty)
                         End If
 
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class ExportHelper
                         End If
 
 
-                        If GetCachedValue() IsNot Nothing And showMessages Then
+                        If CachedValue IsNot Nothing And showMessages Then
                             GridHelper.AddLogRow(TranslationModule.Translate("Pretraga artikala unutar klase: ") & CallerVerifier.GetString2(-1144118488) & productName, logView, Nothing, String.Empty)
                         End If
 

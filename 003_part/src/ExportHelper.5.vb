@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Grid
 
 Partial Public NotInheritable Class ExportHelper
-    Public Shared Sub DecodeBarcode(ByVal barcode As String, ByVal priceColumn As String, ByVal priceLabel As String, ByRef productId As Integer, ByRef unitId As Integer, ByRef productName As String, ByRef productCode As String, Optional ByRef quantity As Decimal = 1, Optional ByRef price As Decimal = 0, Optional ByRef altPrice As Decimal = 0, Optional ByRef log As String = "", Optional ByVal showMessages As Boolean = False, Optional ByVal extraOption As Boolean = False, Optional ByRef taxRate As Decimal = 0, Optional ByRef priceFromBarcode As Boolean = False, Optional ByRef quantityFromBarcode As Boolean = False, Optional ByRef itemCode As String = "", Optional ByRef isWeightBarcode As Boolean = False, Optional ByVal forceFormatCheck As Boolean = False, Optional ByRef found As Boolean = False, Optional ByVal command As SqlClient.SqlCommand = Nothing, Optional ByVal logView As GridView = Nothing, Optional ByVal useAlert As Boolean = False, Optional ByRef unitName As String = "", Optional ByRef costPrice As Decimal = 0, Optional ByRef categoryId As Integer = 0, Optional ByRef supplierId As Integer = 0, Optional ByRef discount As Decimal = 0, Optional ByRef extraValue As Integer = 0, Optional ByRef groupId As Integer = 0, Optional ByRef isActive As Boolean = False, Optional ByRef parentId As Integer = 0, Optional ByRef parentName As String = "", Optional ByRef typeId As Integer = 0, Optional ByRef codeNumber As Integer = 0, Optional ByRef stockQuantity As Decimal = 0)
+    Public Shared Sub GetMaterialInfo(ByVal barcode As String, ByVal priceColumn As String, ByVal priceLabel As String, ByRef productId As Integer, ByRef unitId As Integer, ByRef productName As String, ByRef productCode As String, Optional ByRef quantity As Decimal = 1, Optional ByRef price As Decimal = 0, Optional ByRef altPrice As Decimal = 0, Optional ByRef log As String = "", Optional ByVal showMessages As Boolean = False, Optional ByVal extraOption As Boolean = False, Optional ByRef taxRate As Decimal = 0, Optional ByRef priceFromBarcode As Boolean = False, Optional ByRef quantityFromBarcode As Boolean = False, Optional ByRef itemCode As String = "", Optional ByRef isWeightBarcode As Boolean = False, Optional ByVal forceFormatCheck As Boolean = False, Optional ByRef found As Boolean = False, Optional ByVal command As SqlClient.SqlCommand = Nothing, Optional ByVal logView As GridView = Nothing, Optional ByVal useAlert As Boolean = False, Optional ByRef unitName As String = "", Optional ByRef costPrice As Decimal = 0, Optional ByRef categoryId As Integer = 0, Optional ByRef supplierId As Integer = 0, Optional ByRef discount As Decimal = 0, Optional ByRef extraValue As Integer = 0, Optional ByRef groupId As Integer = 0, Optional ByRef isActive As Boolean = False, Optional ByRef parentId As Integer = 0, Optional ByRef parentName As String = "", Optional ByRef typeId As Integer = 0, Optional ByRef codeNumber As Integer = 0, Optional ByRef stockQuantity As Decimal = 0)
         Try
             Dim reader As SqlClient.SqlDataReader, productRow As DataRow, formatRow As DataRow, codePart As String = String.Empty
             If barcode.Length = 0 Then
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class ExportHelper
                             parentName = productName
                         End If
                     Else
-                        If Not GetCachedValue() Is Nothing And showMessages Then GridHelper.AddLogRow(CallerVerifier.GetString2(-1143893351) & productId, logView, Nothing, String.Empty)
+                        If Not CachedValue Is Nothing And showMessages Then GridHelper.AddLogRow(CallerVerifier.GetString2(-1143893351) & productId, logView, Nothing, String.Empty)
                         command.CommandText = sql
                         reader = command.ExecuteReader
                         If reader.HasRows Then
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class ExportHelper
                                 codeNumber = Integer.Parse(reader(CallerVerifier.GetString2(-1143027958)))
                             End If
                         End If
-                        If Not GetCachedValue() Is Nothing And showMessages Then GridHelper.AddLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143893420)) + CallerVerifier.GetString2(-1144118488) + productName, logView, Nothing, String.Empty)
+                        If Not CachedValue Is Nothing And showMessages Then GridHelper.AddLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143893420)) + CallerVerifier.GetString2(-1144118488) + productName, logView, Nothing, String.Empty)
                         reader.Close()
                         reader = Nothing
                         If parentId > 0 Then

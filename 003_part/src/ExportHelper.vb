@@ -52,10 +52,10 @@ Partial Public NotInheritable Class ExportHelper
                                                     True, True, True, True, Nothing, String.Empty, Nothing)
             My.Forms.AppHost.AddOwnedForm(browserForm)
             browserForm.ShowDialog()
-            ' The chosen row is read from FormLauncher.CurrentRow2 after the dialog closes; if it
+            ' The chosen row is read from FormLauncher.CurrentRow after the dialog closes; if it
             ' is Nothing, an empty string is returned.
-            If FormLauncher.CurrentRow2 IsNot Nothing Then
-                Return FormLauncher.CurrentRow2(CallerVerifier.GetString2(-1143883795))
+            If FormLauncher.CurrentRow IsNot Nothing Then
+                Return FormLauncher.CurrentRow(CallerVerifier.GetString2(-1143883795))
             Else
                 Return String.Empty
             End If
@@ -262,11 +262,11 @@ Partial Public NotInheritable Class ExportHelper
             number8 = 0
             Dim amount6 As Decimal = 0D
 
-            LoadRecordValues(wmPedidoFamilia, Tabla, selectSQL, id_lin, number1, mensaje, text1, amount1, amount2, computedTotal, codeText,
+            GetMaterialInfo(wmPedidoFamilia, Tabla, selectSQL, id_lin, number1, mensaje, text1, amount1, amount2, computedTotal, codeText,
                              False, False, amount3, skipCheck, flag1, text2, flag2, False, flag3,
                              myCmdSpecific, grd, Verbose, text3, amount4, number2, number3, amount5, number4, number5,
                              flag4, number6, text4, number7, number8, amount6)
-            ' LoadRecordValues can switch off the amount check even when the caller asked for it.
+            ' GetMaterialInfo can switch off the amount check even when the caller asked for it.
             If skipCheck Then Comprobar = False
             ' A zero id_lin after loading means no record was found; the message names the order
             ' family that was looked up.
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class ExportHelper
             number8 = 0
             Dim amount6 As Decimal = 0D
 
-            LoadRecordValues(wmPedidoFamilia, Tabla, selectSQL, id_lin, number1, mensaje, text1, amount1, amount2, computedTotal, codeText,
+            GetMaterialInfo(wmPedidoFamilia, Tabla, selectSQL, id_lin, number1, mensaje, text1, amount1, amount2, computedTotal, codeText,
                              False, False, amount3, skipCheck, flag1, text2, flag2, False, flag3,
                              myCmdSpecific, grd, Verbose, text3, amount4, number2, number3, amount5, number4, number5,
                              flag4, number6, text4, number7, number8, amount6)
@@ -449,6 +449,52 @@ Partial Public NotInheritable Class ExportHelper
             Dim roundedSeconds As Double = Math.Round(elapsed.TotalSeconds, 3)
             timeItem.Caption = roundedSeconds.ToString()
         End Try
+    End Function
+
+    ''' <summary>
+    ''' The record lookups and saves by code that the editors, transfers and list forms call with the
+    ''' long argument list (code, table, field, then the values they read back: id, message, found,
+    ''' exists...). Their code and SQL are not in the source: nothing is looked up or saved, the
+    ''' caller's variables keep their values, and each reports False.
+    ''' </summary>
+    Public Shared Function SaveRecordSql(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function SaveRecordOleDb(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function CheckRecord(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ResolveCodeSql(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ResolveCodeOleDb(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function SaveEntrySql(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function SaveEntryOleDb(ByVal code As String, ByVal table As String, ByVal field As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The entry of an item line by its code into a document's grid, with the same long argument
+    ''' list. Its code is not in the source: no line is added.
+    ''' </summary>
+    Public Shared Function ProcessEntryCode(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As GridView, ByVal code As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
+    End Function
+
+    Public Shared Function AddItemByCode(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As GridView, ByVal code As String, ByVal ParamArray values() As Object) As Boolean
+        Return False
     End Function
 
 End Class

@@ -285,7 +285,9 @@ Partial Module FormLauncher
         End Try
     End Sub
 
-    Public Sub OpenGridForm(owner As DevExpress.XtraEditors.XtraForm, firstFilter As String, caption As String, secondFilter As String)
+    ' The filter and caption are taken as Object so that a call with Nothing for both, OpenGridForm(form,
+    ' Nothing, Nothing, text), binds to the grid overload (FormLauncher.7) it means.
+    Public Sub OpenGridForm(owner As DevExpress.XtraEditors.XtraForm, firstFilter As Object, caption As Object, secondFilter As String)
         Try
             Dim nosf = String.Empty
             SplashScreenManager.ShowForm(owner, GetType(WaitForm), True, True, False)
@@ -404,6 +406,21 @@ Partial Module FormLauncher
         Public Property TimeoutSeconds As Integer = 0
         Public Property IsDirty As Boolean = False
         Public Property TagLabel As String = String.Empty
+        ' The register entry of a posted document's line that PostLedgerEntry writes: the document
+        ' and item kind, name, quantity, VAT and total, item list, paid flag, send flag, comment and
+        ' the day and shortage counts.
+        Public Property Esodo_ParastatikoId As Integer
+        Public Property Esodo_EidosId As Integer
+        Public Property Esodo_Onoma As String = String.Empty
+        Public Property Esodo_Posotita As Decimal
+        Public Property Esodo_FpaAxia As Decimal
+        Public Property Esodo_Synoliki As Decimal
+        Public Property Esodo_List1 As Integer
+        Public Property Esodo_Eksofleitai As Integer
+        Public Property Esodo_Apostoli As Boolean
+        Public Property Esodo_Comment As String = String.Empty
+        Public Property Esodo_Meres As Integer
+        Public Property Esodo_Dian As Integer
 
         ' The values of one entry line that SaveEntryLine writes, read through the accessors below.
         ' The document import sets them through setters whose names are all that is left of them

@@ -97,6 +97,46 @@ Partial Module FormLauncher
     ' The group-send option that the export settings turn on.
     Public IsRunningAsTool As Boolean = False
 
+    ' The category id that the amount checks and the product export filter on. The settings code
+    ' that sets it is not in the source, so it stays 0.
+    Public ActiveGrid As Integer = 0
+
+    ''' <summary>
+    ''' The licence's feature flags (CodeChars) under the name some callers use.
+    ''' </summary>
+    Public ReadOnly Property ActiveFilter As List(Of Char)
+        Get
+            Return CodeChars
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The licence's record allowance (TotalPages) under the name the appointment editor uses: 0
+    ''' refuses the save.
+    ''' </summary>
+    Public ReadOnly Property ReadOnlyMode As Integer
+        Get
+            Return TotalPages
+        End Get
+    End Property
+
+    ''' <summary>The name the document import uses for SaveEntryLine.</summary>
+    Public Function obi(insertCommand As SqlCommand, ByVal lookupCommand As SqlCommand, settings As FormatSettings) As FlagHolder
+        Return SaveEntryLine(insertCommand, lookupCommand, settings)
+    End Function
+
+    ''' <summary>
+    ''' Writes a posted document's line into the accounts register through the prepared item
+    ''' command. Its code is not in the source, so the entry is not written: it fails with that
+    ''' message, and the posting rolls the document back.
+    ''' </summary>
+    Public Function PostLedgerEntry(itemsCommand As SqlCommand, ByVal queryCommand As SqlCommand, entry As FormatSettings) As FlagHolder
+        Dim result As New FlagHolder
+        result.SetStatus(False)
+        result.SetStatus(NameOf(PostLedgerEntry))
+        Return result
+    End Function
+
     Public Function SaveEntryLine(insertCommand As SqlCommand, ByVal lookupCommand As SqlCommand, settings As FormatSettings) As FlagHolder
         Dim result As New FlagHolder
         Try

@@ -427,4 +427,11 @@ Partial Public NotInheritable Class GridHelper
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' The same save for callers that pass no list for the new row values: the save fills its own.
+    ''' </summary>
+    Public Shared Function SaveGridChanges(ByVal form As XtraForm, ByVal view As GridView, ByVal tableName As String, ByVal sourceName As String, ByVal keyField As String, ByVal columnLists As ProcessingState.ColumnLists, ByVal columnNames As List(Of String), ByVal oldValues As List(Of String), ByRef deletedKeys As List(Of String), ByVal extraColumns As List(Of String), ByVal extraValues As List(Of String), ByVal includeKey As Boolean) As Boolean
+        Return SaveGridChanges(form, view, tableName, sourceName, keyField, columnLists, columnNames, oldValues, New List(Of String), deletedKeys, extraColumns, extraValues, includeKey)
+    End Function
 End Class

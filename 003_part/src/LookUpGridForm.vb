@@ -346,4 +346,47 @@ Public NotInheritable Class LookUpGridForm
 
 #End Region
 
+#Region " Linked window "
+
+    ''' <summary>
+    ''' The open window is the one ServiceRegistry slot 57 holds for the list windows that work on
+    ''' it: they read its grid view (DataView, DetailGridView) to add rows, and reload it when
+    ''' their focused row changes or after they save.
+    ''' </summary>
+    Private Sub RegisterWindow(sender As Object, e As EventArgs) Handles Me.Shown
+        ServiceRegistry.SetSlot57(Me)
+    End Sub
+
+    Private Sub UnregisterWindow(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If ServiceRegistry.GetSlot57() Is Me Then ServiceRegistry.SetSlot57(Nothing)
+    End Sub
+
+    Public Function DataView() As DevExpress.XtraGrid.Views.Grid.GridView
+        Return Me.GridView1
+    End Function
+
+    Public ReadOnly Property DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
+        Get
+            Return Me.GridView1
+        End Get
+    End Property
+
+    Public Sub ReloadData()
+        PopulateDataGrid()
+    End Sub
+
+    Public Sub LoadSelectedId()
+        PopulateDataGrid()
+    End Sub
+
+    Public Sub AddStatusEditor()
+        PopulateDataGrid()
+    End Sub
+
+    Public Sub StatusbarXtraFormGridUpdate()
+        PopulateDataGrid()
+    End Sub
+
+#End Region
+
 End Class

@@ -14,7 +14,7 @@ Partial Module PaymentGateway2
     ''' Asks the user for a bank code, posts it, and returns the Id from the response. Every failure
     ''' path returns an empty string, so callers cannot tell a cancelled prompt from a server error.
     ''' </summary>
-    Private Async Function ReadMemoAsync2(EditText As MemoEdit) As Task(Of String)
+    Friend Async Function ReadMemoByIdAsync(EditText As MemoEdit) As Task(Of String)
         Try
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
             Await SetEnabledAsync(True)

@@ -12,7 +12,7 @@ Partial Module PaymentGateway2
     ''' DataTable with a 1-based sequence column. Any other Label loads no config and leaves Caption
     ''' empty. If building the table fails, it shows an alert and returns Nothing.
     ''' </summary>
-    Public Async Function ExportTableAsync2(Label As String, Config As PosSettings2, summaryMemo As MemoEdit, DetailMemo As MemoEdit) As Task(Of DataTable)
+    Public Async Function ExportTableByIdAsync(Label As String, Config As PosSettings2, summaryMemo As MemoEdit, DetailMemo As MemoEdit) As Task(Of DataTable)
 
         Try
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)

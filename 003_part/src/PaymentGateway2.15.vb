@@ -8,7 +8,7 @@ Partial Module PaymentGateway2
     ''' Follows the next-page links until a page has no next link and returns every result gathered;
     ''' returns Nothing on an empty token or on a failure outside the page loop.
     ''' </summary>
-    Public Async Function GetRecordListByIdAsync2(filter As String, token As String, path As String) As Task(Of List(Of ResultItem))
+    Public Async Function GetSummaryListByKeyAsync(filter As String, token As String, path As String) As Task(Of List(Of ResultItem))
         Try
             If token = String.Empty Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014673), 10000)

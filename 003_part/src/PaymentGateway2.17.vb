@@ -115,7 +115,7 @@ Partial Module PaymentGateway2
     ''' Returns True only when the file exists at the combined path and has been opened. Every other
     ''' outcome shows an alert or fills statusMemo and returns False.
     ''' </summary>
-    Public Async Function ReadTextAsync(ByVal code As String, ByVal statusMemo As MemoEdit) As Task(Of Boolean)
+    Public Async Function ValidateCodeAsync(ByVal code As String, ByVal statusMemo As MemoEdit) As Task(Of Boolean)
         Try
             ' With no saved setting, the folder comes back as an empty string.
             Dim gFolder As String = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144005980), String.Empty))

@@ -59,7 +59,7 @@ Partial Module PaymentGateway2
         End Try
     End Function
 
-    Private Async Function ProcessRequestAsync(vData As PaymentGateway2.Credentials, Optional txeToken As DevExpress.XtraEditors.MemoEdit = Nothing) As Task(Of PaymentGateway2.PaymentResponse)
+    Friend Async Function ProcessRequestByIdAsync(vData As PaymentGateway2.Credentials, Optional txeToken As DevExpress.XtraEditors.MemoEdit = Nothing) As Task(Of PaymentGateway2.PaymentResponse)
         Dim Result As PaymentGateway2.PaymentResponse
         Try
             If PaymentGateway2.CachedConfig.Nexi Is Nothing Then PaymentGateway2.LoadConfig()
@@ -110,7 +110,7 @@ Partial Module PaymentGateway2
         Return Result
     End Function
 
-    Private Async Function ReadMemoByKeyAsync(Optional txeToken As DevExpress.XtraEditors.MemoEdit = Nothing) As Task(Of String)
+    Friend Async Function ReadMemoByKeyAsync(Optional txeToken As DevExpress.XtraEditors.MemoEdit = Nothing) As Task(Of String)
         Dim Result As String
         Try
             If PaymentGateway2.CachedConfig.EPay Is Nothing Then PaymentGateway2.LoadConfig()

@@ -10,7 +10,7 @@ Partial Module PaymentGateway2
     ''' Returns processed_transactions on success. Validation failures and exceptions all return the
     ''' same fallback value, after an alert.
     ''' </summary>
-    Friend Async Function SubmitPosTransactionAsync(ByVal settings As PosSettings2) As Task(Of String)
+    Friend Async Function ReadStateAsync(ByVal settings As PosSettings2) As Task(Of String)
         Try
             If settings Is Nothing Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144019139), 5000)
@@ -108,7 +108,7 @@ Partial Module PaymentGateway2
     ''' <summary>
     ''' Returns the parsed response, or Nothing on any failure. outputEdit is optional.
     ''' </summary>
-    Friend Async Function SendMellonRequestAsync(ByVal payload As Credentials, ByVal outputEdit As MemoEdit) As Task(Of PaymentResponse)
+    Friend Async Function ProcessRequestAsync(ByVal payload As Credentials, ByVal outputEdit As MemoEdit) As Task(Of PaymentResponse)
         Try
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
             Dim httpClient As New HttpClient()

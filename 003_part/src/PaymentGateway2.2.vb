@@ -322,8 +322,8 @@ Partial Module PaymentGateway2
             ElseIf RefreshAge.Days > 29 Or DateTime.Compare(RefreshTime.AddMinutes(-5), DateTime.Now) < 0 Then
                 Await LoginMellonCustomerAsync()
             ElseIf AccessAge.TotalHours >= 8 Or DateTime.Compare(AccessTime.AddMinutes(-5), DateTime.Now) < 0 Or ForceRefresh Then
-                Dim NewAccessToken As String = Await ReadTextAsync(CachedConfig.Mellon.POS_TokenRefreshCustomer, Nothing)
-                ' An empty reply from ReadTextAsync means the refresh token did not work, so the
+                Dim NewAccessToken As String = Await Mellon_S2S_Token(CachedConfig.Mellon.POS_TokenRefreshCustomer, Nothing)
+                ' An empty reply from Mellon_S2S_Token means the refresh token did not work, so the
                 ' code falls back to the full startup.
                 If NewAccessToken = String.Empty Then
                     Await LoginMellonCustomerAsync()

@@ -193,7 +193,7 @@ Partial Module PaymentGateway2
     ''' The third argument is used as the terminal segment of the URL. Pages are followed through
     ''' NextPage and merged into one list.
     ''' </summary>
-    Public Async Function GetRecordListAsync2(_sessionId As String, _apiKey As String, _transactionId As String) As Task(Of List(Of ResultItem))
+    Public Async Function GetSummaryListAsync(_sessionId As String, _apiKey As String, _transactionId As String) As Task(Of List(Of ResultItem))
         Try
             If _apiKey = String.Empty Then GridHelper.ShowTimedAlert("Invalid terminal id.", 10000) : Return Nothing
 

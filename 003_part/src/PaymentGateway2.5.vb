@@ -252,7 +252,7 @@ Partial Module PaymentGateway2
     ''' Returns the merchant's terminals as a two-column table (Id, TerminalID), fetched page by
     ''' page. Failures are reported through success False and a message, not thrown.
     ''' </summary>
-    Public Async Function GetMellonTerminalsAsync(ByVal merchantId As String) As Threading.Tasks.Task(Of OperationResult2)
+    Public Async Function ParseResultByKeyAsync(ByVal merchantId As String) As Threading.Tasks.Task(Of OperationResult2)
         Dim result As New OperationResult2()
 
         ' In VB this test is also true for a Nothing merchantId. The method returns before any

@@ -108,7 +108,7 @@ Partial Module PaymentGateway2
             Dim tokenResult As New PaymentResponse()
             ' If no token comes back, the stored tokens and their times stay unchanged and nothing
             ' is saved.
-            tokenResult = Await ProcessRequestAsync(customerCredentials, Nothing)
+            tokenResult = Await ProcessRequestByIdAsync(customerCredentials, Nothing)
 
             If tokenResult IsNot Nothing Then
                 CachedConfig.Nexi.POS_TokenAccessCustomer = tokenResult.access

@@ -15,6 +15,151 @@ Partial Module PaymentGateway2
     ' How many repairs of the installed package the licence still allows, as LicenseManager reads it.
     Public AvailableRepairs As Integer
 
+    ' The files of an update that UpdateProgressForm downloads and unpacks (address, file name).
+    Public Entries As New List(Of GridRow)
+    ' The product the registration form selects, and the terminal the terminal test picks.
+    Public ProductId As Integer
+    Public SelectedTerminal As ResultItem2
+
+    ''' <summary>
+    ''' The service type of an e-invoicing session, as the session's ServiceType holds it.
+    ''' </summary>
+    Public Enum can_type
+        nws_can_notDefined = 0
+        nws_can_ST_TR = 1
+        nws_can_ST_UR = 2
+        nws_can_ST_MO = 3
+    End Enum
+
+    ''' <summary>
+    ''' The cached provider settings, the terminal list page, the payment request and the JSON
+    ''' settings under the names some forms use; ApiPrefix is the Mellon API version segment that
+    ''' follows its endpoint.
+    ''' </summary>
+    Public Property Settings As PosConfig
+        Get
+            Return CachedConfig
+        End Get
+        Set(value As PosConfig)
+            CachedConfig = value
+        End Set
+    End Property
+
+    Public Property TerminalResponse As TerminalPage
+        Get
+            Return execPayloadPage
+        End Get
+        Set(value As TerminalPage)
+            execPayloadPage = value
+        End Set
+    End Property
+
+    Public ReadOnly Property CurrentRequest As PaymentRequest
+        Get
+            Return CurrentPaymentRequest
+        End Get
+    End Property
+
+    Public ReadOnly Property JsonWriteSettings As Newtonsoft.Json.JsonSerializerSettings
+        Get
+            Return JsonSettings
+        End Get
+    End Property
+
+    Public ReadOnly Property ApiPrefix As String
+        Get
+            Return CachedConfig.Mellon.Version
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' A card payment for a saved receipt, under the names the receipt forms use: the payment of
+    ''' ProcessCardPaymentAsync, whose arguments follow the fourth (a flag it does not need).
+    ''' </summary>
+    Public Function ProcessPaymentAsync(receiptId As Integer, methodId As Integer, providerType As Integer, confirm As Boolean, transactionType As Integer, amount As Integer, tip As Integer, instalments As Integer, hasContent As Boolean, slot As Integer, itemIndex As Integer, parentTransaction As String, form As DevExpress.XtraEditors.XtraForm, statusLabel As DevExpress.XtraEditors.LabelControl, picture As DevExpress.XtraEditors.PictureEdit, logMemo As DevExpress.XtraEditors.MemoEdit, responseMemo As DevExpress.XtraEditors.MemoEdit, errorMemo As DevExpress.XtraEditors.MemoEdit, token As String, offset As Integer, isSecure As Boolean) As Task(Of Boolean)
+        Return ProcessCardPaymentAsync(receiptId, methodId, providerType, transactionType, amount, tip, instalments, hasContent, slot, itemIndex, parentTransaction, form, statusLabel, picture, logMemo, responseMemo, errorMemo, token, offset, isSecure)
+    End Function
+
+    Public Function ChargePaymentAsync(receiptId As Integer, methodId As Integer, providerType As Integer, confirm As Boolean, transactionType As Integer, amount As Integer, tip As Integer, instalments As Integer, hasContent As Boolean, slot As Integer, itemIndex As Integer, parentTransaction As String, form As DevExpress.XtraEditors.XtraForm, statusLabel As DevExpress.XtraEditors.LabelControl, picture As DevExpress.XtraEditors.PictureEdit, logMemo As DevExpress.XtraEditors.MemoEdit, responseMemo As DevExpress.XtraEditors.MemoEdit, errorMemo As DevExpress.XtraEditors.MemoEdit, token As String, offset As Integer, isSecure As Boolean) As Task(Of Boolean)
+        Return ProcessCardPaymentAsync(receiptId, methodId, providerType, transactionType, amount, tip, instalments, hasContent, slot, itemIndex, parentTransaction, form, statusLabel, picture, logMemo, responseMemo, errorMemo, token, offset, isSecure)
+    End Function
+
+    ''' <summary>
+    ''' The provider label of a POS project (1 Mellon, 4 EPay), as the transaction exports take it;
+    ''' other providers have no export and give an empty label.
+    ''' </summary>
+    Public Function GetProjectKey(ByVal projectId As Integer) As String
+        Select Case projectId
+            Case 1
+                Return CallerVerifier.GetString2(-1144014419)
+            Case 4
+                Return CallerVerifier.GetString2(-1144014408)
+            Case Else
+                Return String.Empty
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' The text a memo or window shows for a terminal's reply (DescribeTransaction) and for a card
+    ''' payment's details (its fields as indented JSON).
+    ''' </summary>
+    Public Function FormatTransactionResult(ByVal response As TransactionResult2) As String
+        Return DescribeTransaction(response)
+    End Function
+
+    Public Function FormatPaymentDetails(ByVal details As CardPaymentDetails) As String
+        Return Newtonsoft.Json.JsonConvert.SerializeObject(details, Newtonsoft.Json.Formatting.Indented)
+    End Function
+
+    Public Function FormatCardDetails(ByVal details As CardPaymentDetails) As String
+        Return FormatPaymentDetails(details)
+    End Function
+
+    ''' <summary>
+    ''' The other names the forms use for the EPay terminal list, the ASP code read and the
+    ''' transaction lookup, and the transaction kind's label that the report passes on.
+    ''' </summary>
+    Public Function ParseResultAsync(ByVal customerToken As String) As Task(Of OperationResult2)
+        Return EPay_Terminal_List(customerToken)
+    End Function
+
+    Public Function ReadCodeAsync() As Task(Of String)
+        Return por_ext_ApiCallAsync()
+    End Function
+
+    Public Function GetTransactionAsync(ByVal key As String, ByVal transactionId As String) As Task(Of TransactionResult2)
+        Return GetTransactionByIdAsync(key, transactionId)
+    End Function
+
+    Public Function GetListAsync(ByVal transactionKind As Integer) As String
+        Return GetPaymentLabel(transactionKind)
+    End Function
+
+    ''' <summary>The EPay transaction details (GetRecordByKeyAsync) for the report's key and query.</summary>
+    Public Function GetEntryListAsync(ByVal filter As String, ByVal accessToken As String, ByVal query As String) As Task(Of List(Of TransactionModels.TransactionDetail))
+        Return GetRecordByKeyAsync(accessToken, query)
+    End Function
+
+    ''' <summary>
+    ''' Steps of the POS test and transaction report whose code is not in the source: the acquirer
+    ''' list is empty (its columns only), a content view shows the content as it is, and a terminal
+    ''' line gives no card details, which the caller skips.
+    ''' </summary>
+    Public Function GetSingleAsync() As DataTable
+        Dim table As New DataTable()
+        table.Columns.Add("id", GetType(Integer))
+        table.Columns.Add("Name", GetType(String))
+        Return table
+    End Function
+
+    Public Function ViewContent(ByVal content As String) As String
+        Return content
+    End Function
+
+    Public Function BuildCardDetails(ByVal item As Global.LineItem) As CardPaymentDetails
+        Return Nothing
+    End Function
+
     ''' <summary>
     ''' The expiry (exp claim) of a provider's JWT access or refresh token, as local time.
     ''' </summary>

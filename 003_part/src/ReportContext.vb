@@ -786,7 +786,7 @@ Partial Public NotInheritable Class ReportContext
 
     End Class
 
-    Public NotInheritable Class PrintState
+    Partial Public NotInheritable Class PrintState
 #Region " Shared Fields "
         Private Shared SqlText As String
         Private Shared OwnerForm As XtraForm
@@ -1170,5 +1170,204 @@ Partial Public NotInheritable Class ReportContext
     End Class
 
 #End Region
+
+
+    Partial Public NotInheritable Class PrintJobRunner
+
+        ' The series' settings that the account posting reads: the company number and the column
+        ' suffixes of the four amount slots, and the selected code. The code that loads them is not in
+        ' the source, so they keep their defaults.
+        Public Shared ccal As Integer
+        Public Shared ccax As String = String.Empty
+        Public Shared cda As String = String.Empty
+        Public Shared ccs As String = String.Empty
+        Public Shared cdh As String = String.Empty
+        Public Shared SelectedCount As Integer
+
+        ''' <summary>
+        ''' The names the callers use for RunPrintJobOperation. PrintReport's two amounts are the
+        ''' record's report values that the main window keeps.
+        ''' </summary>
+        Public Shared Sub PrintReport(form As XtraForm, documentId As Integer, saveXml As Boolean, isReprint As Boolean, showMessages As Boolean, firstAmount As Decimal, secondAmount As Decimal, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean, exportOption As Boolean, printerName As String, exportFolder As String, copies As Byte, logView As GridView)
+            RunPrintJobOperation(form, documentId, saveXml, isReprint, showMessages, firstAmount, secondAmount, sendToPrinter, saveToFile, notify, exportOption, printerName, exportFolder, copies, logView)
+        End Sub
+
+        ''' <summary>
+        ''' Appends the job's timing log to the log file named logName in the program's folder, one
+        ''' line per job with its time and document. The names the callers use are LogPrintJob and
+        ''' RunJobs with these two arguments.
+        ''' </summary>
+        Public Shared Sub SaveJobLog(documentId As Integer, logName As String)
+            Try
+                File.AppendAllText(Path.Combine(AppHelper.GetOrCreateAppFolder(), logName & ".log"), Now.ToString("yyyy-MM-dd HH:mm:ss") & vbTab & documentId.ToString() & vbTab & TimingLog & Environment.NewLine)
+            Catch ex As Exception
+                GridHelper.ShowTimedAlert(ex.Message, 10000)
+            End Try
+        End Sub
+
+        Public Shared Sub LogPrintJob(documentId As Integer, logName As String)
+            SaveJobLog(documentId, logName)
+        End Sub
+
+        Public Shared Sub RunJobs(documentId As Integer, logName As String)
+            SaveJobLog(documentId, logName)
+        End Sub
+
+        ''' <summary>
+        ''' The file a copy is exported to: a time stamp and the copy number, in the given folder,
+        ''' with the extension the callers replace for the copy's other files.
+        ''' </summary>
+        Friend Shared Function BuildExportFileName(ds As DataSet, folder As String, copyIndex As Byte) As String
+            Return AppHelper.CombinePathSegments(folder, Now.ToString("yyyyMMddHHmmss") & "_" & copyIndex.ToString() & CallerVerifier.GetString2(-1144006067))
+        End Function
+
+        ''' <summary>
+        ''' The steps of the print job whose own code is not in the source: loading the series' print
+        ''' settings and the document's details into the fields above, preparing each copy's data and
+        ''' its copy text, the special copies, the check before a transmitted document is printed, and
+        ''' the template settings. They change nothing, so the job runs with the settings' defaults;
+        ''' the special copies and the check report failure, so nothing is printed unchecked.
+        ''' </summary>
+        Private Shared Sub LoadPrintSettings(seriesId As Integer, showMessages As Boolean)
+        End Sub
+
+        Private Shared Sub LoadDocumentInfo(documentId As Integer)
+        End Sub
+
+        Private Shared Sub PrepareReportData(ds As DataSet, isCopy As Boolean, showMessages As Boolean)
+        End Sub
+
+        Private Shared Function BuildCopyValue(ds As DataSet, isCopy As Boolean, showMessages As Boolean) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Function PrintSpecialCopies(mode As Short, documentId As Integer, seriesId As Integer, saveXml As Boolean, showMessages As Boolean) As Boolean
+            Return False
+        End Function
+
+        Private Shared Function ValidateBeforePrint(documentId As Integer) As Boolean
+            Return False
+        End Function
+
+        Public Shared Sub SODSeedConfigView()
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' The print of a record right after it is saved, under the names its callers use: the record's
+    ''' print job (PrintJobRunner) with the flags they pass.
+    ''' </summary>
+    Partial Public NotInheritable Class PrintState
+
+        Private Shared Sub Print(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            PrintJobRunner.RunPrintJobOperation(form, documentId, saveXml, False, showMessages, 0D, 0D, sendToPrinter, saveToFile, notify, True, String.Empty, String.Empty, 0, Nothing)
+        End Sub
+
+        Public Shared Sub PrintDocument(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub PrintRecord(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub PrintEntry(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub ShowPrintPreview(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub UpdateOrderStatus(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub OrderViewOnTable(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub ParLoadFunction(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        Public Shared Sub yqt(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
+            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
+        End Sub
+
+        ''' <summary>The export file name of a copy (PrintJobRunner.BuildExportFileName).</summary>
+        Public Shared Function GeneratePdfArchive(ds As DataSet, folder As String, copyIndex As Byte) As String
+            Return PrintJobRunner.BuildExportFileName(ds, folder, copyIndex)
+        End Function
+
+    End Class
+
+    Partial Public NotInheritable Class DispatchDataLoader
+
+        ''' <summary>The name the print preview uses for LoadDispatchDataSet.</summary>
+        Public Shared Function sp_DOCinStorno(documentId As Integer, showMessages As Boolean, firstAmount As Decimal, secondAmount As Decimal) As Task(Of DataSet)
+            Return LoadDispatchDataSet(documentId, showMessages, firstAmount, secondAmount)
+        End Function
+
+        ''' <summary>
+        ''' The titles of a document type and of a delivery purpose. Their texts are not in the source,
+        ''' so, like the hidden strings, each number stands for its title.
+        ''' </summary>
+        Public Shared Function GetTypeDescription(documentType As Integer) As String
+            Return documentType.ToString()
+        End Function
+
+        Public Shared Function GetTypeCaption(documentType As Object) As String
+            Return AppHelper.ToStringOrEmpty(documentType)
+        End Function
+
+        Public Shared Function GetReceivingPurposeText(purpose As Integer) As String
+            Return purpose.ToString()
+        End Function
+
+        ''' <summary>
+        ''' The queries of the document's tables and the steps that read its issuer, the extra fields
+        ''' of its header and lines and its card payments into them. Their SQL and code are not in the
+        ''' source: the queries are empty, so the load stops at its first fill and reports that the
+        ''' document could not be loaded.
+        ''' </summary>
+        Private Shared Sub LoadIssuerDetails(documentId As Integer)
+        End Sub
+
+        Private Shared Function BuildHeaderQuery(documentId As Integer) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Function BuildPartyQuery(partyId As Integer, addressId As Integer) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Function BuildSeriesQuery(seriesId As Integer) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Function BuildLinesQuery(documentId As Integer) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Function BuildLineDetailsQuery(documentId As Integer) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Function BuildLineExtrasQuery(documentId As Integer) As String
+            Return String.Empty
+        End Function
+
+        Private Shared Sub ApplyLineExtras(row As DataRow, extras As String)
+        End Sub
+
+        Private Shared Sub ApplyHeaderExtras(row As DataRow, extras As String)
+        End Sub
+
+        Private Shared Sub AddPaymentDetails(ds As DataSet, payment As PaymentGateway2.CardPaymentDetails, paymentId As Integer, slot As Integer)
+        End Sub
+
+    End Class
 
 End Class

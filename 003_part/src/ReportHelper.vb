@@ -25,9 +25,9 @@ Public Class ReportHelper
     Public Shared Sub ShowControlPreview(crl As Windows.Forms.Control, title As String)
         Try
             Dim csss As New LandscapeReport
-            csss.GetPictureBox.Image = GetControlImage(crl, System.Drawing.Color.Transparent)
+            csss.PictureBox.Image = GetControlImage(crl, System.Drawing.Color.Transparent)
 
-            csss.GetTitleLabel.Text = title
+            csss.TitleLabel.Text = title
 
 
             DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(csss)

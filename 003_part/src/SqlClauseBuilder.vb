@@ -24,6 +24,18 @@ Public NotInheritable Class SqlClauseBuilder
         End Try
     End Function
 
+    ''' <summary>
+    ''' The SELECT of a table's columns that the record editors read a record with (the caller
+    ''' appends the key condition).
+    ''' </summary>
+    Public Shared Function BuildColumnSelection(ByVal tableName As String, columns As IEnumerable, ByVal useBrackets As Boolean) As String
+        Dim names As IEnumerable(Of String) = columns.Cast(Of Object)().Select(Function(column) CStr(column))
+        If useBrackets Then
+            Return "SELECT [" & String.Join("], [", names) & "] FROM " & tableName
+        End If
+        Return "SELECT " & String.Join(", ", names) & " FROM " & tableName
+    End Function
+
     Public Shared Function AppendRowValues(ByVal table As DataTable, insertPrefix As String, ByRef scripts As List(Of String), ByVal excludedColumns As List(Of String), logView As DevExpress.XtraGrid.Views.Grid.GridView, ByRef rowCount As Integer, logList As DevExpress.XtraEditors.ListBoxControl) As Boolean
         Try
             Dim column As DataColumn = Nothing

@@ -453,5 +453,52 @@ Partial Public NotInheritable Class WooCommerceSync
         End Try
     End Function
 
+#Region "Names the product sync forms use"
+
+    ''' <summary>
+    ''' The shop's categories (GetCategoriesAsync), the category table keyed for lookups by local id
+    ''' (getTableKey), a category's remote parent id (getRowCat), its category line
+    ''' (getProductCategoryLine2) and image (product_ProductCategoryImage), under the names the
+    ''' product sync forms use.
+    ''' </summary>
+    Public Shared Function GetProductCategoriesAsync(ByVal wc As WCObject, ByVal perPage As Integer) As Task(Of List(Of ProductCategory))
+        Return GetCategoriesAsync(wc, perPage)
+    End Function
+
+    Public Shared Function GetAllProductCategoryAsync(ByVal wc As WCObject, ByVal perPage As Integer) As Task(Of List(Of ProductCategory))
+        Return GetCategoriesAsync(wc, perPage)
+    End Function
+
+    Public Shared Function PrepareCategoryTable(ByVal table As DataTable) As DataTable
+        Return getTableKey(table)
+    End Function
+
+    Public Shared Function FindParentCategoryId(ByVal table As DataTable, ByVal categoryId As Integer) As Integer
+        Return getRowCat(table, categoryId)
+    End Function
+
+    Public Shared Function GetProductCategoryLines(ByVal table As DataTable, ByVal categoryId As Integer) As ProductCategoryLine
+        Return getProductCategoryLine2(table, categoryId)
+    End Function
+
+    Public Shared Function BuildCategoryImage(ByVal categoryId As Integer, ByVal imageFileName As String) As WooCommerceNET.WooCommerce.v2.ProductCategoryImage
+        Return product_ProductCategoryImage(categoryId, imageFileName)
+    End Function
+
+    ''' <summary>
+    ''' Steps of the service-order graphics sync whose code is not in the source: the order table
+    ''' is kept as the form keyed it, and the valuations are not sent.
+    ''' </summary>
+    Public Shared Function PrepareFileTable(ByVal table As DataTable) As DataTable
+        Return table
+    End Function
+
+    Public Shared Sub SyncValuations(ByVal logView As DevExpress.XtraGrid.Views.Grid.GridView)
+    End Sub
+
+    Public Shared Sub ImportValuations(ByVal logView As DevExpress.XtraGrid.Views.Grid.GridView)
+    End Sub
+
+#End Region
 
 End Class
