@@ -2359,12 +2359,6 @@ Public NotInheritable Class ProcessingState
         Public Template As String
 
         ' The fields the document forms read and write on this layout.
-        Public SelectedId1 As Integer
-        Public SelectedText1 As String
-        Public SelectedId2 As Integer
-        Public SelectedText2 As String
-        Public SelectedId3 As Integer
-        Public SelectedText3 As String
         Public SelectedId As Integer
         Public SelectedName As String
         Public BranchId As Integer
@@ -2379,12 +2373,105 @@ Public NotInheritable Class ProcessingState
         Public DocumentPrefix As String
         Public DocumentNumber As Integer
         Public Notes As String
-        Public bandbl_KhachHangID As Integer
-        Public bandbl_KhachHang As String
-        Public bandbl_ContainerID As Integer
-        Public bandbl_Container As String
-        Public bandbl_KhoHangID As Integer
-        Public bandbl_KhoHang As String
+
+        ' The entry list's three selections (1 branch, 2 department, 3 section) under the names the
+        ' pickers write them with.
+        Public Property SelectedId1 As Integer
+            Get
+                Return BranchId
+            End Get
+            Set(value As Integer)
+                BranchId = value
+            End Set
+        End Property
+        Public Property SelectedText1 As String
+            Get
+                Return BranchName
+            End Get
+            Set(value As String)
+                BranchName = value
+            End Set
+        End Property
+        Public Property SelectedId2 As Integer
+            Get
+                Return DepartmentId
+            End Get
+            Set(value As Integer)
+                DepartmentId = value
+            End Set
+        End Property
+        Public Property SelectedText2 As String
+            Get
+                Return DepartmentName
+            End Get
+            Set(value As String)
+                DepartmentName = value
+            End Set
+        End Property
+        Public Property SelectedId3 As Integer
+            Get
+                Return SectionId
+            End Get
+            Set(value As Integer)
+                SectionId = value
+            End Set
+        End Property
+        Public Property SelectedText3 As String
+            Get
+                Return SectionName
+            End Get
+            Set(value As String)
+                SectionName = value
+            End Set
+        End Property
+        Public Property bandbl_KhachHangID As Integer
+            Get
+                Return BranchId
+            End Get
+            Set(value As Integer)
+                BranchId = value
+            End Set
+        End Property
+        Public Property bandbl_KhachHang As String
+            Get
+                Return BranchName
+            End Get
+            Set(value As String)
+                BranchName = value
+            End Set
+        End Property
+        Public Property bandbl_ContainerID As Integer
+            Get
+                Return DepartmentId
+            End Get
+            Set(value As Integer)
+                DepartmentId = value
+            End Set
+        End Property
+        Public Property bandbl_Container As String
+            Get
+                Return DepartmentName
+            End Get
+            Set(value As String)
+                DepartmentName = value
+            End Set
+        End Property
+        Public Property bandbl_KhoHangID As Integer
+            Get
+                Return SectionId
+            End Get
+            Set(value As Integer)
+                SectionId = value
+            End Set
+        End Property
+        Public Property bandbl_KhoHang As String
+            Get
+                Return SectionName
+            End Get
+            Set(value As String)
+                SectionName = value
+            End Set
+        End Property
     End Structure
 
 End Class

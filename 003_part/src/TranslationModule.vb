@@ -240,6 +240,7 @@ Module TranslationModule
         End Try
     End Sub
 
+    <System.Runtime.CompilerServices.Extension()>
     Public Function Translate(ByVal text As String) As String
         Try
             ' In Visual Basic a Nothing string also equals String.Empty, so Nothing returns an
