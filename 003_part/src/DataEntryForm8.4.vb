@@ -74,9 +74,9 @@ Partial Public NotInheritable Class DataEntryForm8
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144172206) & ex.Message.ToString, 10000)
                 End Try
                 Dim client As New HttpClient()
-                Dim request As New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.Settings.ASP_EndPoint & CallerVerifier.GetString2(-1144172253))
+                Dim request As New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144172253))
                 ' The header value is a fixed prefix followed by the API token from settings.
-                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.Settings.ASP_APIToken)
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.ASP_APIToken)
 
                 client.DefaultRequestHeaders.TryAddWithoutValidation(CallerVerifier.GetString2(-1144063661), CallerVerifier.GetString2(-1144013257))
                 Dim output As String = String.Empty
