@@ -78,15 +78,15 @@ Partial Public NotInheritable Class AllocationForm3
                     ' GetRate still returns the old rate here, because ApplyRate runs only in the
                     ' Finally block. Applying the rate before this loop would divide by the new
                     ' rate and leave the values unchanged.
-                    roundedValue = Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, valueColumn) / ServiceRegistry.GetSlot08().GetRate(TargetId), FormLauncher.RoundingDigits)
-                    ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(rowIndex, valueColumn, Math.Round(roundedValue * AppHelper.ParseRoundedDecimal(GetRateEdit().EditValue, 8), FormLauncher.RoundingDigits))
+                    roundedValue = Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, valueColumn) / ServiceRegistry.GetSlot08().GetStoredValue(TargetId), FormLauncher.RoundingDigits)
+                    ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(rowIndex, valueColumn, Math.Round(roundedValue * AppHelper.ParseRoundedDecimal(SpinBox27.EditValue, 8), FormLauncher.RoundingDigits))
                 End If
             Next
         Catch
         Finally
             ' Runs even when the loop fails. The stored rate then moves to the editor value
             ' although some rows may not have been rebased.
-            ServiceRegistry.GetSlot08().ApplyRate(TargetId, AppHelper.ParseRoundedDecimal(GetRateEdit().EditValue, 8))
+            ServiceRegistry.GetSlot08().StoreValue(TargetId, AppHelper.ParseRoundedDecimal(SpinBox27.EditValue, 8))
             ' EndUpdate sits in Finally so the grid is always unlocked and repainted, even after
             ' an exception.
             ServiceRegistry.GetSlot08().MainGrid.EndUpdate()
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class AllocationForm3
                     ' TextBox21 holds the target's total and SpinBox25 the amount. Example: total
                     ' 1000, rate 10, new amount 120; a row with 250 gives 250*120 / (1000/10) =
                     ' 300, before the division by the row's value column.
-                    newValue = Math.Round(Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(SpinBox25.EditValue, 8), FormLauncher.RoundingDigits) / (TextBox21.EditValue / GetRateEdit().EditValue), FormLauncher.RoundingDigits)
+                    newValue = Math.Round(Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(SpinBox25.EditValue, 8), FormLauncher.RoundingDigits) / (TextBox21.EditValue / SpinBox27.EditValue), FormLauncher.RoundingDigits)
                     newValue = Math.Round(newValue / ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, valueColumn), FormLauncher.RoundingDigits)
                     ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(rowIndex, resultColumn, newValue)
                     ServiceRegistry.GetSlot08().RecalculateRow(rowIndex)
@@ -144,13 +144,13 @@ Partial Public NotInheritable Class AllocationForm3
             ' Set before assigning so the rate change event is swallowed. It is cleared after, in
             ' case the value did not change and no event fired, so the next user edit is not lost.
             IgnoreEditChange = True
-            GetRateEdit().EditValue = ServiceRegistry.GetSlot08().GetRate(TargetId)
+            SpinBox27.EditValue = ServiceRegistry.GetSlot08().GetStoredValue(TargetId)
             IgnoreEditChange = False
             IgnoreAmountChange = True
             ' The amount is the total divided by the current rate, which is the inverse of the
             ' scaling that RedistributeRows undoes. A zero rate makes this throw, and the Catch
             ' leaves the amount box unchanged.
-            SpinBox25.EditValue = Math.Round(TextBox21.EditValue / GetRateEdit().EditValue, FormLauncher.RoundingDigits)
+            SpinBox25.EditValue = Math.Round(TextBox21.EditValue / SpinBox27.EditValue, FormLauncher.RoundingDigits)
             IgnoreAmountChange = False
         Catch
         End Try
@@ -169,8 +169,8 @@ Partial Public NotInheritable Class AllocationForm3
     End Sub
     Private Sub OpenFocusedRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Rows without an id in the hidden column "2074" open nothing.
-        If GetLinkGridView().GetRowCellValue(GetLinkGridView().FocusedRowHandle, GetLinkGridView().Columns("2074")) Is DBNull.Value Then Exit Sub
-        FormLauncher.OpenRepositoryLookUpGrid(Me, GetLinkGridView().GetRowCellValue(GetLinkGridView().FocusedRowHandle, GetLinkGridView().Columns("2074")), Nothing, String.Empty, Nothing, False, Nothing, GetLinkGridView(), Nothing, Nothing)
+        If GridView45.GetRowCellValue(GridView45.FocusedRowHandle, GridView45.Columns("2074")) Is DBNull.Value Then Exit Sub
+        FormLauncher.OpenRepositoryLookUpGrid(Me, GridView45.GetRowCellValue(GridView45.FocusedRowHandle, GridView45.Columns("2074")), Nothing, String.Empty, Nothing, False, Nothing, GridView45, Nothing, Nothing)
     End Sub
     Private Sub OnOpenRowClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         OpenFocusedRow(Nothing, Nothing)
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class AllocationForm3
             End If
             Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
             Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
-            Dim selectedId As Integer = CInt(GetLinkGridView().GetRowCellValue(GetLinkGridView().FocusedRowHandle, GetLinkGridView().Columns("2074")))
+            Dim selectedId As Integer = CInt(GridView45.GetRowCellValue(GridView45.FocusedRowHandle, GridView45.Columns("2074")))
             ' The value is read before the link cell is set and written back afterwards, so the
             ' row keeps its prior value, rounded, whatever setting the link does.
             roundedValue = Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, valueColumn), FormLauncher.RoundingDigits)
@@ -259,8 +259,8 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub OnValidateAndOpen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' The lookup is opened only after its current value passes validation.
-            If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().RegionLookUp2, String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, ServiceRegistry.GetSlot08().RegionLookUp2.EditValue, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, "2074", Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, "2074", Nothing)
             End If
         Catch
         End Try

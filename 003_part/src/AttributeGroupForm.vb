@@ -2,6 +2,13 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
 Public NotInheritable Class AttributeGroupForm
+    ' RecordGridForm28, the child window (slot 55), reads this form's grid view as GridView.
+    Friend ReadOnly Property GridView As DevExpress.XtraGrid.Views.Grid.GridView
+        Get
+            Return MainGridView
+        End Get
+    End Property
+
     Private strConnect As String = "attribute_group"
     Private Model1 As ProcessingState.ColumnLists = Nothing
 

@@ -344,7 +344,7 @@ Public NotInheritable Class WeightClassForm
                     ' provedu obnovení dat
                     Me.LoadData()
                     ' provedu obnovení pohledu mimo
-                    ServiceRegistry.GetSlot55().ConfigureQuantityRepository()
+                    ServiceRegistry.GetSlot55().RefreshRecordQuery()
                 End If
             End If
 
