@@ -210,22 +210,6 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The rate AllocationForm3 last applied to a target's item rows (the rows whose key column holds
-    ''' the target id). A target starts at 1, so its first rebase divides by 1.
-    ''' </summary>
-    Private ReadOnly _targetRates As New Dictionary(Of Integer, Decimal)
-
-    Public Function GetRate(targetId As Integer) As Decimal
-        Dim rate As Decimal
-        If _targetRates.TryGetValue(targetId, rate) Then Return rate
-        Return 1D
-    End Function
-
-    Public Sub ApplyRate(targetId As Integer, rate As Decimal)
-        _targetRates(targetId) = rate
-    End Sub
-
     Private Sub HandleInvalidRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs)
         ' This stops the grid from showing its own message when row validation fails.
         e.ExceptionMode = ExceptionMode.NoAction
