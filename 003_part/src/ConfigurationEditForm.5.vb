@@ -248,9 +248,9 @@ Partial Public NotInheritable Class ConfigurationEditForm
             End If
             If _isNewRecord = True Then
                 If _closeAfterSave = True Then
-                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.ExpenseSearchLookUp)
-                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.TeamSearchLookUp)
-                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.ActivitySearchLookUp)
+                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.ProductSearch)
+                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.SupplierSearch)
+                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.WarehouseSearch)
                 ElseIf _allowMultiple = True Then
                     CloseWithResult(newId)
                 Else

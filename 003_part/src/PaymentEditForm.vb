@@ -193,7 +193,7 @@ Public NotInheritable Class PaymentEditForm
                     ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().AppStoreLoad(main_id)
+                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(main_id)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

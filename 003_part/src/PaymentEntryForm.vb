@@ -201,7 +201,7 @@ Public NotInheritable Class PaymentEntryForm
                     Me.Close()
                 End If
                 If ServiceRegistry.GetSlot90() IsNot Nothing Then
-                    ServiceRegistry.GetSlot90().nmr(IrsaliyeID)
+                    ServiceRegistry.GetSlot90().SetMode(IrsaliyeID)
                 End If
             End If
         Catch ex As Exception

@@ -65,10 +65,10 @@ Public NotInheritable Class RecordListForm16
 
             ' And evaluates both sides, so GetSlot90 is called even when userShow is False.
             If userShow And ServiceRegistry.GetSlot90() IsNot Nothing Then
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().homePageFilter)
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().homePagePriceFrom)
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().homePagePriceTo)
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().homePageAddCat)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().UnitLookUp)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().LookUpEdit06)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().LookUpEdit04)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().LookUpEdit02)
             End If
 
         Catch ex As Exception

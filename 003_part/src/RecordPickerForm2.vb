@@ -168,22 +168,22 @@ Public Class RecordPickerForm2
         Try
             Try
                 If xFormMode = 1 Then
-                    ServiceRegistry.GetSlot90().txtMemId1.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
-                    ServiceRegistry.GetSlot90().txtMemNo1.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
-                    ServiceRegistry.GetSlot90().txtMemName1.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
-                    ServiceRegistry.GetSlot90().txtEntryDate1.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
+                    ServiceRegistry.GetSlot90().QuantityTextBox.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
+                    ServiceRegistry.GetSlot90().PriceTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
+                    ServiceRegistry.GetSlot90().TaxTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
+                    ServiceRegistry.GetSlot90().TotalTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
 
                 ElseIf xFormMode = 2 Then
-                    ServiceRegistry.GetSlot90().txtMemId2.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
-                    ServiceRegistry.GetSlot90().txtMemNo2.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
-                    ServiceRegistry.GetSlot90().txtMemName2.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
-                    ServiceRegistry.GetSlot90().txtEntryDate2.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
+                    ServiceRegistry.GetSlot90().ContactEdit.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
+                    ServiceRegistry.GetSlot90().CategoryEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
+                    ServiceRegistry.GetSlot90().OwnerEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
+                    ServiceRegistry.GetSlot90().EndDateEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
 
                 ElseIf xFormMode = 3 Then
-                    ServiceRegistry.GetSlot90().txtMemId3.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
-                    ServiceRegistry.GetSlot90().txtMemNo3.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
-                    ServiceRegistry.GetSlot90().txtMemName3.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
-                    ServiceRegistry.GetSlot90().txtEntryDate3.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
+                    ServiceRegistry.GetSlot90().DiscountEdit.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
+                    ServiceRegistry.GetSlot90().ShippingEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
+                    ServiceRegistry.GetSlot90().PriceEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
+                    ServiceRegistry.GetSlot90().QuantityEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
 
                 End If
             Catch ex As Exception
@@ -193,10 +193,10 @@ Public Class RecordPickerForm2
             GridHelper.ShowTimedAlert("Error :" & ex.Message.ToString, 10000)
         Finally
             ' This runs even when xFormMode matches none of the branches or the copy failed, so
-            ' LoadMemberDetails is always called. CInt throws if the focused row has no membership
+            ' SetChoiceValue is always called. CInt throws if the focused row has no membership
             ' value; that exception reaches the caller, which swallows it and still closes the
             ' form.
-            ServiceRegistry.GetSlot90().LoadMemberDetails(xFormMode, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString))))
+            ServiceRegistry.GetSlot90().SetChoiceValue(xFormMode, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString))))
         End Try
 
     End Sub
