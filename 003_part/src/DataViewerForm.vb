@@ -235,7 +235,7 @@ Public NotInheritable Class DataViewerForm
         Try
             ' Mode 0 makes the grid read-only. Mode -1 checks the edit option and opens the edit
             ' window at once. Any other value leaves the edit option unchecked.
-            SessionMode = ServiceRegistry.GetSlot08().cdeo
+            SessionMode = ServiceRegistry.GetSlot08().EditMode
             If SessionMode = 0 Then
                 ExpandItem.Caption = TranslationModule.Translate("Số record hiện thị: ")
                 MainGridView.OptionsBehavior.ReadOnly = True

@@ -230,21 +230,21 @@ Partial Public NotInheritable Class GridDataForm3
         Dim focused As Integer
         Dim colItem As GridColumn
         Try
-            focused = ServiceRegistry.GetSlot09().gridContact.FocusedRowHandle
+            focused = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
             If MainGridView.IsGroupRow(focused) = True Then
                 nullirGridSource()
                 IdKita = 0
                 NoKita = String.Empty
                 _selectedId = 0
             Else
-                colItem = ServiceRegistry.GetSlot09().gridContact.Columns.ColumnByFieldName("id_dop")
-                IdKita = CInt(ServiceRegistry.GetSlot09().gridContact.GetRowCellValue(focused, colItem))
-                _selectedId = CInt(ServiceRegistry.GetSlot09().gridContact.GetRowCellValue(focused, ServiceRegistry.GetSlot09().gridContact.Columns.ColumnByFieldName("id_dep")))
-                NoKita = CStr(ServiceRegistry.GetSlot09().gridContact.GetRowCellValue(focused, ServiceRegistry.GetSlot09().gridContact.Columns.ColumnByFieldName("no_dop")))
+                colItem = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("id_dop")
+                IdKita = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, colItem))
+                _selectedId = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("id_dep")))
+                NoKita = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("no_dop")))
                 Me.Text = "Depo Customer - " + NoKita
                 ' TotalItem holds the target quantity from the focused header row, and resetColor
                 ' subtracts the entered quantity from it.
-                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetSlot09().gridContact.GetRowCellValue(focused, ServiceRegistry.GetSlot09().gridContact.Columns.ColumnByFieldName("qtyrecord")), FormLauncher.UnitPrecision).ToString()
+                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("qtyrecord")), FormLauncher.UnitPrecision).ToString()
 
                 ' _itemCount, _pageId and _layoutMode are looked up in a chain. A zero in either
                 ' check below clears the grid and leaves the previous lists in place.
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class GridDataForm3
         Try
             ' Access level 0 makes the grid read-only, and -1 opens the follow-up window at once.
             ' Any other level leaves it closed.
-            _sortState = ServiceRegistry.GetSlot09().AccessLevel
+            _sortState = ServiceRegistry.GetSlot09().ActiveState
             If _sortState = 0 Then
                 DetailInfoItem.Caption = CallerVerifier.GetString2(-1143354977)
                 MainGridView.OptionsBehavior.ReadOnly = True
@@ -352,17 +352,17 @@ Partial Public NotInheritable Class GridDataForm3
             Dim focused As Integer
             Dim colItem As GridColumn
 
-            focused = ServiceRegistry.GetSlot09().gridContact.FocusedRowHandle
-            If ServiceRegistry.GetSlot09().gridContact.IsGroupRow(focused) = True Then
+            focused = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
+            If ServiceRegistry.GetSlot09()._gridView2.IsGroupRow(focused) = True Then
                 IdKita = 0
                 NoKita = String.Empty
                 _selectedId = 0
             Else
 
-                colItem = ServiceRegistry.GetSlot08().grd_header.Columns.ColumnByFieldName("id_dop")
-                IdKita = CInt(ServiceRegistry.GetSlot09().gridContact.GetRowCellValue(focused, colItem))
-                _selectedId = CInt(ServiceRegistry.GetSlot08().grd_header.GetRowCellValue(focused, ServiceRegistry.GetSlot09().gridContact.Columns.ColumnByFieldName("id_dep")))
-                NoKita = CStr(ServiceRegistry.GetSlot09().gridContact.GetRowCellValue(focused, ServiceRegistry.GetSlot09().gridContact.Columns.ColumnByFieldName("no_dop")))
+                colItem = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("id_dop")
+                IdKita = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, colItem))
+                _selectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("id_dep")))
+                NoKita = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("no_dop")))
             End If
 
 

@@ -954,9 +954,9 @@ Public NotInheritable Class ItemPickerForm4
             If Not ServiceRegistry.GetSlot33() Is Nothing Then
                 ServiceRegistry.GetSlot33().LoadSelectedItems(selection)
             ElseIf Not ServiceRegistry.GetSlot08() Is Nothing Then
-                ServiceRegistry.GetSlot08().LoadSelectedItems(selection)
+                ServiceRegistry.GetSlot08().ImportTable(selection)
             ElseIf Not ServiceRegistry.GetSlot09() Is Nothing Then
-                ServiceRegistry.GetSlot09().LoadSelectedItems(selection)
+                ServiceRegistry.GetSlot09().AppendRows(selection)
             End If
 
             Me.Close()

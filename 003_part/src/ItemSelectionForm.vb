@@ -1059,7 +1059,7 @@ Public NotInheritable Class ItemSelectionForm
                 If ServiceRegistry.GetSlot33() IsNot Nothing Then
                     ServiceRegistry.GetSlot33().RefreshRowAllocations(sourceView.FocusedRowHandle)
                 ElseIf ServiceRegistry.GetSlot08() IsNot Nothing Then
-                    ServiceRegistry.GetSlot08().RefreshRowAllocations(sourceView.FocusedRowHandle)
+                    ServiceRegistry.GetSlot08().RecalculateRow(sourceView.FocusedRowHandle)
                 End If
             End If
 
