@@ -265,9 +265,9 @@ Public NotInheritable Class AllocationForm2
                 ' A value of 1 goes through GetSlot33 and any other value through GetSlot08.
                 ' BtnCancel_Click only gets here for 1 or 2.
                 If Me.cronvinculociones = 1 Then
-                    ServiceRegistry.GetSlot33().asov(consultas, -1, -1)
+                    ServiceRegistry.GetSlot33().AddRow(consultas, -1, -1)
                 Else
-                    ServiceRegistry.GetSlot08().cdia(consultas, -1, -1)
+                    ServiceRegistry.GetSlot08().AppendRow(consultas, -1, -1)
                 End If
 
                 Dim focusrow As Integer = gridVista.FocusedRowHandle
@@ -287,12 +287,12 @@ Public NotInheritable Class AllocationForm2
                 ' Nothing.
                 If Not ServiceRegistry.GetSlot08() Is Nothing Then
                     If ModeSwitch.EditValue = False Then
-                        ServiceRegistry.GetSlot08().cdju()
+                        ServiceRegistry.GetSlot08().RecalculateMargin()
                     Else
-                        ServiceRegistry.GetSlot08().cdjt()
+                        ServiceRegistry.GetSlot08().RecalculateFromPrice()
                     End If
                 ElseIf Not ServiceRegistry.GetSlot33() Is Nothing Then
-                    ServiceRegistry.GetSlot33().asox(focusrow)
+                    ServiceRegistry.GetSlot33().RecalculateRow(focusrow)
                 End If
 
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Be clickeado para continuar."), 5000)

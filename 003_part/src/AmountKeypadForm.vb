@@ -22,10 +22,10 @@ Public NotInheritable Class AmountKeypadForm
 
     Private Sub AmountKeypadForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
-            If ServiceRegistry.GetSlot33().PayShortcutKey.ToString.Length > 0 Then
+            If ServiceRegistry.GetSlot33().SeparatorChar.ToString.Length > 0 Then
                 ' The form has KeyPreview on, so Ctrl plus the configured key reaches here from
                 ' any control; letter keys report upper-case character codes.
-                If (e.Control) And e.KeyCode = Asc(ServiceRegistry.GetSlot33().PayShortcutKey) Then
+                If (e.Control) And e.KeyCode = Asc(ServiceRegistry.GetSlot33().SeparatorChar) Then
                     Call ConfirmButton_Click(Nothing, Nothing)
                 End If
             End If
@@ -109,7 +109,7 @@ Public NotInheritable Class AmountKeypadForm
     Private Sub AmountKeypadForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             FormLauncher.RestoreFormBounds(Me, 500, 500)
-            ConfirmButton.Text = ServiceRegistry.GetSlot33().PaymentButton.Text
+            ConfirmButton.Text = ServiceRegistry.GetSlot33().ApplyButton.Text
             Text = ConfirmButton.Text
             AmountEdit.EditValue = totalecarrello
             AmountEdit.EditValue = totalecarrello
@@ -150,8 +150,8 @@ Public NotInheritable Class AmountKeypadForm
             Dim resita_ As String = "Resto: " + Math.Round(AppHelper.ParseRoundedDecimal(AmountEdit.EditValue, 8), 2, MidpointRounding.AwayFromZero).ToString + " Incasso: " + Math.Round(nopagato, 2, MidpointRounding.AwayFromZero).ToString
             Dim tuttoit As String = TranslationModule.Translate("campopagtot") + " " + Math.Round(AppHelper.ParseRoundedDecimal(RemainderEdit.EditValue, 8), 2, MidpointRounding.AwayFromZero).ToString
             ' Display errors are swallowed so a failing customer display never interrupts entry.
-            If ServiceRegistry.GetSlot33().HasCustomerDisplay Then
-                ServiceRegistry.GetSlot33().ShowCustomerDisplay(resita_, tuttoit)
+            If ServiceRegistry.GetSlot33().UsePoleDisplay Then
+                ServiceRegistry.GetSlot33().WriteTwoLines(resita_, tuttoit)
             End If
         Catch
         End Try

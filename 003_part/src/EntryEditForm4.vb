@@ -81,8 +81,8 @@ Public NotInheritable Class EntryEditForm4
             Dim value As String = TranslationModule.Translate("Core.PO_QTY") & ": " & Math.Round(AmountEdit.EditValue, 2).ToString
             Dim value_price As String = TranslationModule.Translate("Core.PO_PRICE") & ": " & Math.Round(DifferenceEdit.EditValue, 2)
 
-            If ServiceRegistry.GetSlot33().ShowTotals Then
-                ServiceRegistry.GetSlot33().UpdateTotals(value, value_price)
+            If ServiceRegistry.GetSlot33().UsePoleDisplay Then
+                ServiceRegistry.GetSlot33().WriteTwoLines(value, value_price)
             End If
 
         End Try

@@ -952,7 +952,7 @@ Public NotInheritable Class ItemPickerForm4
             ' Only the first registered receiver gets the table. If none is registered, the form
             ' still closes.
             If Not ServiceRegistry.GetSlot33() Is Nothing Then
-                ServiceRegistry.GetSlot33().LoadSelectedItems(selection)
+                ServiceRegistry.GetSlot33().AppendRows(selection)
             ElseIf Not ServiceRegistry.GetSlot08() Is Nothing Then
                 ServiceRegistry.GetSlot08().LoadSelectedItems(selection)
             ElseIf Not ServiceRegistry.GetSlot09() Is Nothing Then

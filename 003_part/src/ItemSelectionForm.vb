@@ -1057,7 +1057,7 @@ Public NotInheritable Class ItemSelectionForm
                 ' Only the first registered owner form, slot 33 before slot 08, is asked to
                 ' refresh.
                 If ServiceRegistry.GetSlot33() IsNot Nothing Then
-                    ServiceRegistry.GetSlot33().RefreshRowAllocations(sourceView.FocusedRowHandle)
+                    ServiceRegistry.GetSlot33().RecalculateRow(sourceView.FocusedRowHandle)
                 ElseIf ServiceRegistry.GetSlot08() IsNot Nothing Then
                     ServiceRegistry.GetSlot08().RefreshRowAllocations(sourceView.FocusedRowHandle)
                 End If

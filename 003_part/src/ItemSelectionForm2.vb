@@ -694,7 +694,7 @@ Public NotInheritable Class ItemSelectionForm2
             gvw.ClearSelection()
             gvw.SelectRow(gvw.FocusedRowHandle)
 
-            ServiceRegistry.GetSlot33().MainGrid.Select()
+            ServiceRegistry.GetSlot33().ItemsGrid.Select()
 
         Catch ex As Exception
 

@@ -165,7 +165,7 @@ Public NotInheritable Class KeypadEntryForm
             ' Only idd below 8 fetches the grid view, and only idd 0 writes cells. For idd 8 and
             ' above, itinfx stays Nothing and the Finally block skips it.
             If idd < 8 Then
-                itinfx = ServiceRegistry.GetSlot33().MainGridView
+                itinfx = ServiceRegistry.GetSlot33().ItemsGridView
             End If
             Try
                 Select Case idd
@@ -173,7 +173,7 @@ Public NotInheritable Class KeypadEntryForm
                         ' The row is recalculated between the two writes, so the second column is
                         ' set after the recalculation has run.
                         itinfx.SetRowCellValue(itinfx.FocusedRowHandle, itinfx.Columns(CallerVerifier.GetString2(-1144126548)), avalhmt)
-                        ServiceRegistry.GetSlot33().RecalculateRow(itinfx.FocusedRowHandle, True)
+                        ServiceRegistry.GetSlot33().RecalculateRow(itinfx.FocusedRowHandle)
                         itinfx.SetRowCellValue(itinfx.FocusedRowHandle, itinfx.Columns(CallerVerifier.GetString2(-1144212110)), pashhmt)
 
 
@@ -184,7 +184,7 @@ Public NotInheritable Class KeypadEntryForm
                 If idd < 8 Then
                     itinfx.ClearSelection()
                     itinfx.SelectRow(itinfx.FocusedRowHandle)
-                    ServiceRegistry.GetSlot33().EntryBox.Select()
+                    ServiceRegistry.GetSlot33().SearchEdit.Select()
                 End If
                 Me.Close()
             End Try

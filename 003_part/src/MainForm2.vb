@@ -271,7 +271,7 @@ Partial Public NotInheritable Class MainForm2
     ''' <summary>
     ''' All of these tables are Nothing until loaded.
     ''' </summary>
-    Public LookupTableA, GroupsTable, UnitsTable, LookupTableB, LookupTableC, SuppliersTable, PaymentsTable As DataTable
+    Public CategoriesTable, GroupsTable, UnitsTable, TaxesTable, CurrenciesTable, SuppliersTable, PaymentsTable As DataTable
 
     Private RowCountA As Integer = 0
     Private HasFilter As Boolean
@@ -318,7 +318,7 @@ Partial Public NotInheritable Class MainForm2
     Private GeneralSettingMode, ExtraCountD, ExtraCountC, ExtraCountB, ExtraCountA, ExportSourceId, EnglishYearTitle As Integer
     Private EndPeriodFactor, DifferenceColumnWidth, CustomerNameIndex, CpColumnIndex, CodeColumn As Integer
     Private ClientNamePrintIndex, ChartDateTypeId, BreadcrumbTextWidthDelta, BreadcrumbLastItemWidthDelta As Integer
-    Private DefaultVatId, _menuMode, _listMode, TextLength, SelectedReportId, CurrentDocumentId, SelectedFilterId As Integer
+    Private DefaultVatId, _menuMode, _listMode, SelectedReportId, CurrentDocumentId, SelectedFilterId As Integer
     Private CurrentUserId, SavedId, LastSavedId, LastRecordId, ReturnItemId, PriceListId, SelectedCategory As Integer
     Private MenuButtonFontSize, MenuButtonStyle, AltButtonStyle, TitleButtonStyle, ListButtonWidth As Integer
     Private ListButtonFontSize, ItemButtonWidth, PrintButtonWidth, PrintCopies, OpenMode As Integer
@@ -342,7 +342,6 @@ Partial Public NotInheritable Class MainForm2
     Private _selectionMode, _reportOptions, UseUnitFactor, ShowSummaryOnExit, SaveSqlToFile, AutoRefreshReport As Boolean
     Private AutoOpenRow, UseAltCaption, IsCreditNote, CopyKeywords, WebSyncFlag, PrintOptions As Boolean
     Private ItemTaxRate, PercentValue, SecondaryAmount As Decimal
-    Private CategoriesTable, TaxesTable, CurrenciesTable As DataTable
     Private SqlScripts As New List(Of String)
     Private MenuEntries As New List(Of String)
     ''' <summary>
@@ -396,6 +395,148 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub ChangeSettings(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' The length FormatAmount's callers pass with it (SelectionForm2).
+    ''' </summary>
+    Public TextLength As Integer
+
+    ''' <summary>
+    ''' Settings and state the windows this form opens read and write on it under these names, and no
+    ''' piece declares: the layout of the payment-code picker, the print window's column widths,
+    ''' picker and order values, the alert and approval switches, the hour shift of the shown dates
+    ''' and the record limit. Nothing in the source loads them, so they start at their type's
+    ''' default: zero, Nothing or False (a zero record limit refuses every new record).
+    ''' </summary>
+    Public SelectionLeft, SelectionTop, SelectionWidth, SelectionHeight, SelectionSplit1, SelectionSplit2 As Integer
+    Public ActiveOnly, UseNoteField, MultiSelection, RequireApproval, IsAutoSend, IsAlertEnabled As Boolean
+    Public CodeSeparator, PercentSuffix, SelectionSeparator, DefaultCategory As String
+    Public PendingOrderCount, CurrentOrderId, CurrentDiscountTypeId, ChangeCounter, HourOffset, arvz As Integer
+    Public ColumnWidth01, ColumnWidth02, ColumnWidth03, ColumnWidth04, ColumnWidth05, ColumnWidth06, ColumnWidth07, ColumnWidth08, ColumnWidth09, ColumnWidth10, ColumnWidth11 As Integer
+    Public ColumnWidth12, ColumnWidth13, ColumnWidth14, ColumnWidth15, ColumnWidth16, ColumnWidth17, ColumnWidth18, ColumnWidth19, ColumnWidth20, ColumnWidth21, ColumnWidth22 As Integer
+    Public PickerSetting1, PickerSetting2, PickerSetting3, PickerSetting9 As Integer
+    Public PickerSetting4 As Boolean
+    Public PickerSetting5, PickerSetting6, PickerSetting7, PickerSetting8 As String
+    ''' <summary>
+    ''' The item group and work captions that EntryEditForm4 and SettingsGridForm fill in. No piece
+    ''' places them on the form, so they are created here and stay unplaced.
+    ''' </summary>
+    Public ItemGroupButton As New DevExpress.XtraEditors.SimpleButton
+    Public txtRabota As New DevExpress.XtraEditors.TextEdit
+
+    ''' <summary>
+    ''' The names other code gives this form's grid view, lookup tables and approval switch.
+    ''' </summary>
+    Friend ReadOnly Property MainView As DevExpress.XtraGrid.Views.Grid.GridView
+        Get
+            Return ItemsGridView
+        End Get
+    End Property
+    Friend ReadOnly Property asnk As DataTable
+        Get
+            Return CategoriesTable
+        End Get
+    End Property
+    Friend ReadOnly Property asnm As DataTable
+        Get
+            Return UnitsTable
+        End Get
+    End Property
+    Friend ReadOnly Property asnn As DataTable
+        Get
+            Return TaxesTable
+        End Get
+    End Property
+    Friend ReadOnly Property asno As DataTable
+        Get
+            Return CurrenciesTable
+        End Get
+    End Property
+    Friend ReadOnly Property asnp As DataTable
+        Get
+            Return SuppliersTable
+        End Get
+    End Property
+    Friend ReadOnly Property asnq As DataTable
+        Get
+            Return PaymentsTable
+        End Get
+    End Property
+    Friend ReadOnly Property arzy As Boolean
+        Get
+            Return RequireApproval
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' ExportHelper's line writer: the receipt's partner is its customer; while it writes a line the
+    ''' cell handlers are off (curRas, curRq), then the committed line is recalculated; the VAT
+    ''' percent of a category comes from the loaded tables (ReadAmountByIndex) or the database
+    ''' (LookupAmount).
+    ''' </summary>
+    Friend ReadOnly Property PartnerId As Integer
+        Get
+            Return ProcessingState.PrimaryRecord.CustomerId
+        End Get
+    End Property
+    Public Property CanRecalculate As Boolean
+        Get
+            Return Not curRas
+        End Get
+        Set(value As Boolean)
+            curRas = Not value
+        End Set
+    End Property
+    Public Property CanRecalculateVat As Boolean
+        Get
+            Return Not curRq
+        End Get
+        Set(value As Boolean)
+            curRq = Not value
+        End Set
+    End Property
+    Public Sub Recalculate()
+        RecalculateRow(ItemsGridView.FocusedRowHandle)
+    End Sub
+    Public Function GetVatPercentFromGrid(ByVal categoryId As Integer) As Decimal
+        Return ReadAmountByIndex(categoryId)
+    End Function
+    Public Function GetVatPercent(ByVal categoryId As Integer) As Decimal
+        Return LookupAmount(categoryId)
+    End Function
+
+    ''' <summary>
+    ''' The amount keypad's steps once the tendered amount is accepted: the balance is set and shown
+    ''' as RunProcess does, then the receipt is saved with its payments.
+    ''' </summary>
+    Public Sub PreparePayment()
+        ProcessingState.PrimaryRecord.Balance = CDec(Math.Round(ProcessingState.PrimaryRecord.TotalAmount - ProcessingState.PrimaryRecord.PaidAmount, 2, MidpointRounding.AwayFromZero))
+        ShowDifference()
+    End Sub
+    Public Function SavePaymentAsync(ByVal hasCustomer As Boolean) As Task(Of Boolean)
+        Return ConfirmAndSaveAsync(False)
+    End Function
+
+    ''' <summary>
+    ''' Steps the windows this form opens call and whose own code is not in the source: refreshing a
+    ''' customer after its receipt is saved, the keypad's pay button, adding a promotion line,
+    ''' refreshing the item information after a group is chosen, and setting up a new entry for a
+    ''' document. They do nothing here, so those jobs stop at what the callers themselves do.
+    ''' </summary>
+    Public Sub RefreshCustomer(ByVal customerKey As Integer)
+    End Sub
+
+    Public Sub KeypadButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Public Sub AddPromoCode(ByVal id As Integer, ByVal price As Decimal, ByVal taxPrice As Decimal, ByVal discount As Decimal, ByVal text As String)
+    End Sub
+
+    Public Sub RefreshItemInformation()
+    End Sub
+
+    Public Sub sistema_nuovaIns(ByVal documentId As Integer)
     End Sub
 
 End Class

@@ -152,7 +152,7 @@ Public NotInheritable Class PrintSelectionForm
             ' and closes the form.
             If _mode = 3 Then
                 Me.btnPrint_Click(Nothing, Nothing)
-                ServiceRegistry.GetSlot33().ReloadPrintQueue()
+                ServiceRegistry.GetSlot33().RefreshReport()
                 Me.Close()
             End If
             ' Saving is available only while slot 33 reports pending orders.
@@ -293,7 +293,7 @@ Public NotInheritable Class PrintSelectionForm
     Private Sub RefreshDocuments()
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot33().ReloadDocuments()
+            ServiceRegistry.GetSlot33().ExportRevisioned()
         Catch exception As Exception
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             GridHelper.ShowTimedAlert(exception.Message.ToString, 10000)
@@ -309,7 +309,7 @@ Public NotInheritable Class PrintSelectionForm
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144746866)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' Hands the full path to slot 33 and then closes this form.
-                ServiceRegistry.GetSlot33().OpenDocument(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(button.Tag)))
+                ServiceRegistry.GetSlot33().ImportFile(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(button.Tag)))
                 Me.Close()
             End If
         Catch exception As Exception
@@ -395,7 +395,7 @@ Public NotInheritable Class PrintSelectionForm
     ''' </summary>
     Private Sub CopyColumnCaptions()
         Try
-            Dim sourceView As GridView = ServiceRegistry.GetSlot33().OrdersGridView
+            Dim sourceView As GridView = ServiceRegistry.GetSlot33().ItemsGridView
             Dim column As GridColumn
             For ix As Integer = 0 To sourceView.Columns.Count - 1
                 column = Me.viewLines.Columns(sourceView.Columns(ix).Name.Replace(CallerVerifier.GetString2(-1144746526), String.Empty))
@@ -821,7 +821,7 @@ Public NotInheritable Class PrintSelectionForm
                 ' With UseLocalNames set and the CodeChars(8) match, names come from
                 ' ImportService. Otherwise each name comes from a scalar query built with
                 ' ToIdLiteral. Both paths fill the same three header fields.
-                If ServiceRegistry.GetSlot33().UseLocalNames And CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144101506) Then
+                If ServiceRegistry.GetSlot33().UseLookupNames And CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144101506) Then
                     header.Rows(0)(CallerVerifier.GetString2(-1144099841)) = ImportService.GetPeriodName(CInt(Me._documentSet.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144118778))))
                     header.Rows(0)(CallerVerifier.GetString2(-1144342076)) = ImportService.GetCustomerName(CInt(Me._documentSet.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144396810))))
                     header.Rows(0)(CallerVerifier.GetString2(-1144745207)) = ImportService.GetSupplierName(CInt(Me._documentSet.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144226630))))

@@ -24,7 +24,7 @@ Public NotInheritable Class SelectionForm
             ' PreviousEdit is the base the remaining amount is subtracted from, so it must come
             ' from the same screen the codes are later added to.
             If selectionMode = 1 Then
-                PreviousEdit.EditValue = ServiceRegistry.GetSlot33().GrandTotalEdit.EditValue
+                PreviousEdit.EditValue = ServiceRegistry.GetSlot33().CountEdit.EditValue
             Else
                 PreviousEdit.EditValue = ServiceRegistry.GetSlot08().GrandTotalEdit.EditValue
             End If

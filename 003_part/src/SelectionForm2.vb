@@ -61,7 +61,7 @@ Public Class SelectionForm2
                     Do While reader.Read
                         ' Each row adds one check button. Its Tag must convert to Integer, because
                         ' the click handler and the totalling both read it with CInt.
-                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().asov(CStr(reader("caj")), ServiceRegistry.GetSlot33().ashr, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().asov(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().asov(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().TextLength, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
                     Loop
                 End If
                 reader.Close()
@@ -70,7 +70,7 @@ Public Class SelectionForm2
                 Dim reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, listQuery, True)
                 If reader.HasRows Then
                     Do While reader.Read
-                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().asov(CStr(reader("caj")), ServiceRegistry.GetSlot33().ashr, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().asov(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().asov(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().TextLength, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
                     Loop
                 End If
                 reader.Close()
@@ -113,7 +113,7 @@ Public Class SelectionForm2
                     DataAccess.ControlTypeName = "select sum(id_ArdigerFiyat*1.9) from PanelEkran where PanelId=" & panelId.ToString & " and id_AliParaBirimi=" & CInt(ctrl.Tag) & ""
                     ardiger1 = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
                     ' Runs once per checked currency, with both totals for that currency.
-                    ServiceRegistry.GetSlot33().asov(CInt(ctrl.Tag), avali1, ardiger1)
+                    ServiceRegistry.GetSlot33().AddRow(CInt(ctrl.Tag), avali1, ardiger1)
                 End If
             Next
         Catch ex As Exception

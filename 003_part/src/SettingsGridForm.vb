@@ -223,16 +223,16 @@ Public NotInheritable Class SettingsGridForm
                     ' Cases 1 and 2 call different SetClientContractId overloads. Case 2 passes
                     ' the contract ID it has just stored.
                     ProcessingState.PrimaryRecord.idcClientContract = aSel
-                    ServiceRegistry.GetSlot33().SetClientContractId(True, False)
+                    ServiceRegistry.GetSlot33().LoadRecord(True, False)
                 ElseIf Me.iDbgValue = 2 Then
                     ProcessingState.PrimaryRecord.idcContract = aSel
-                    ServiceRegistry.GetSlot33().SetClientContractId(ProcessingState.PrimaryRecord.idcContract, True, False)
+                    ServiceRegistry.GetSlot33().LoadRecordDetails(ProcessingState.PrimaryRecord.idcContract, True, False)
                 ElseIf Me.iDbgValue = 3 Then
                     ProcessingState.PrimaryRecord.idcRabType = aSel
                 ElseIf Me.iDbgValue = 4 Then
                     ' Case 4 stores nothing on PrimaryRecord. It passes the ID with -1 for the
                     ' other two arguments.
-                    ServiceRegistry.GetSlot33().SetClientContractId(aSel, Decimal.MinusOne, Decimal.MinusOne)
+                    ServiceRegistry.GetSlot33().AddRow(aSel, Decimal.MinusOne, Decimal.MinusOne)
                 ElseIf Me.iDbgValue = 5 Then
                     ProcessingState.PrimaryRecord.idcFirm = aSel
                 ElseIf Me.iDbgValue = 6 Then
@@ -244,7 +244,7 @@ Public NotInheritable Class SettingsGridForm
                 ElseIf Me.iDbgValue = 13 Then
                     ' Case 13 writes the ID into the focused row of GridView2 on the main screen
                     ' rather than into PrimaryRecord.
-                    ServiceRegistry.GetSlot33().GridView2.SetRowCellValue(ServiceRegistry.GetSlot33().GridView2.FocusedRowHandle, ServiceRegistry.GetSlot33().GridView2.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
+                    ServiceRegistry.GetSlot33().ItemsGridView.SetRowCellValue(ServiceRegistry.GetSlot33().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetSlot33().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
                 ElseIf Me.iDbgValue = 23 Then
                     ProcessingState.PrimaryRecord.idcZp = aSel
                     ' The text is built from two columns of this grid's focused row, joined by a
@@ -254,14 +254,14 @@ Public NotInheritable Class SettingsGridForm
             Else
                 If cmdSelect.Tag = CallerVerifier.GetString2(-1144101506) Then
                     ProcessingState.PrimaryRecord.idcClientContract = aSel
-                    ServiceRegistry.GetSlot33().SetClientContractId(True, False)
+                    ServiceRegistry.GetSlot33().LoadRecord(True, False)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144118448) Then
                     ProcessingState.PrimaryRecord.idcContract = aSel
-                    ServiceRegistry.GetSlot33().SetClientContractId(ProcessingState.PrimaryRecord.idcContract, True, False)
+                    ServiceRegistry.GetSlot33().LoadRecordDetails(ProcessingState.PrimaryRecord.idcContract, True, False)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144116718) Then
                     ProcessingState.PrimaryRecord.idcRabType = aSel
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033896) Then
-                    ServiceRegistry.GetSlot33().SetClientContractId(aSel, Decimal.MinusOne, Decimal.MinusOne)
+                    ServiceRegistry.GetSlot33().AddRow(aSel, Decimal.MinusOne, Decimal.MinusOne)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144110061) Then
                     ProcessingState.PrimaryRecord.idcFirm = aSel
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033957) Then
@@ -271,7 +271,7 @@ Public NotInheritable Class SettingsGridForm
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033397) Then
                     ProcessingState.PrimaryRecord.idcRabota = aSel
                 ElseIf Me.iDbgValue = 13 Then
-                    ServiceRegistry.GetSlot33().GridView2.SetRowCellValue(ServiceRegistry.GetSlot33().GridView2.FocusedRowHandle, ServiceRegistry.GetSlot33().GridView2.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
+                    ServiceRegistry.GetSlot33().ItemsGridView.SetRowCellValue(ServiceRegistry.GetSlot33().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetSlot33().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033922) Then
                     ProcessingState.PrimaryRecord.idcZp = aSel
                     ServiceRegistry.GetSlot33().txtRabota.Text = Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144246832))) & CallerVerifier.GetString2(-1144104199) & Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144118336)))
@@ -283,7 +283,7 @@ Public NotInheritable Class SettingsGridForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The main screen refreshes even when no branch matched or an exception was shown.
-            ServiceRegistry.GetSlot33().RefreshData()
+            ServiceRegistry.GetSlot33().RefreshReport()
         End Try
     End Sub
     Private Sub NewFormItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewFormItem.ItemClick

@@ -130,7 +130,7 @@ Public NotInheritable Class StockAdjustmentForm
             If Not ServiceRegistry.GetSlot08() Is Nothing Then
                 If DirectionToggle.EditValue = False Then ServiceRegistry.GetSlot08().ChangeBookUnits() Else ServiceRegistry.GetSlot08().ChangeBookUnitsOut()
             Else
-                If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().SetTotUnitsOnOwnBook(_row)
+                If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().RecalculateRow(_row)
             End If
 
             GridHelper.ShowErrorAlert(TranslationModule.Translate("CHANGES_SAVED"), 5000)
