@@ -318,7 +318,7 @@ Partial Public NotInheritable Class MainForm2
     Private GeneralSettingMode, ExtraCountD, ExtraCountC, ExtraCountB, ExtraCountA, ExportSourceId, EnglishYearTitle As Integer
     Private EndPeriodFactor, DifferenceColumnWidth, CustomerNameIndex, CpColumnIndex, CodeColumn As Integer
     Private ClientNamePrintIndex, ChartDateTypeId, BreadcrumbTextWidthDelta, BreadcrumbLastItemWidthDelta As Integer
-    Private DefaultVatId, _menuMode, _listMode, SelectedReportId, CurrentDocumentId, SelectedFilterId As Integer
+    Private DefaultVatId, _menuMode, _listMode, TextLength, SelectedReportId, CurrentDocumentId, SelectedFilterId As Integer
     Private CurrentUserId, SavedId, LastSavedId, LastRecordId, ReturnItemId, PriceListId, SelectedCategory As Integer
     Private MenuButtonFontSize, MenuButtonStyle, AltButtonStyle, TitleButtonStyle, ListButtonWidth As Integer
     Private ListButtonFontSize, ItemButtonWidth, PrintButtonWidth, PrintCopies, OpenMode As Integer
@@ -396,11 +396,6 @@ Partial Public NotInheritable Class MainForm2
 
     Private Sub ChangeSettings(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
-
-    ''' <summary>
-    ''' The length FormatAmount's callers pass with it (SelectionForm2).
-    ''' </summary>
-    Public TextLength As Integer
 
     ''' <summary>
     ''' Settings and state the windows this form opens read and write on it under these names, and no

@@ -63,4 +63,7 @@ Partial Class PurchaseForm
     Friend WithEvents ExtraCheckFive As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ExtraButtonTwelve As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ExtraGroupThree As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents rbFilterByItemSales As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents StockFlagCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents MinimumBalanceEdit As DevExpress.XtraEditors.SpinEdit
 End Class

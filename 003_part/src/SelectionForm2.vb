@@ -61,7 +61,7 @@ Public Class SelectionForm2
                     Do While reader.Read
                         ' Each row adds one check button. Its Tag must convert to Integer, because
                         ' the click handler and the totalling both read it with CInt.
-                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().TextLength, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
                     Loop
                 End If
                 reader.Close()
@@ -70,7 +70,7 @@ Public Class SelectionForm2
                 Dim reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, listQuery, True)
                 If reader.HasRows Then
                     Do While reader.Read
-                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().TextLength, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
                     Loop
                 End If
                 reader.Close()

@@ -220,7 +220,7 @@ Public NotInheritable Class SettingsGridForm
         Try
             If Me.cmdSelect Is Nothing Then
                 If Me.iDbgValue = 1 Then
-                    ' Cases 1 and 2 call different SetClientContractId overloads. Case 2 passes
+                    ' Case 1 reloads the order and case 2 loads the contract's details. Case 2 passes
                     ' the contract ID it has just stored.
                     ProcessingState.PrimaryRecord.idcClientContract = aSel
                     ServiceRegistry.GetSlot33().LoadRecord(True, False)
@@ -242,7 +242,7 @@ Public NotInheritable Class SettingsGridForm
                 ElseIf Me.iDbgValue = 8 Then
                     ProcessingState.PrimaryRecord.idcRabota = aSel
                 ElseIf Me.iDbgValue = 13 Then
-                    ' Case 13 writes the ID into the focused row of GridView2 on the main screen
+                    ' Case 13 writes the ID into the focused row of the main screen's items grid
                     ' rather than into PrimaryRecord.
                     ServiceRegistry.GetSlot33().ItemsGridView.SetRowCellValue(ServiceRegistry.GetSlot33().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetSlot33().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
                 ElseIf Me.iDbgValue = 23 Then
@@ -283,7 +283,7 @@ Public NotInheritable Class SettingsGridForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The main screen refreshes even when no branch matched or an exception was shown.
-            ServiceRegistry.GetSlot33().RefreshReport()
+            ServiceRegistry.GetSlot33().UpdateStatusText2()
         End Try
     End Sub
     Private Sub NewFormItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewFormItem.ItemClick

@@ -488,7 +488,7 @@ Public NotInheritable Class VirtualKeyboardForm
     ''' the target already holds the mirrored text and is not set back to the initial text.
     ''' </summary>
     Private Sub QwertyKeyboard(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = Keys.Escape Then
+        If e.KeyCode = System.Windows.Forms.Keys.Escape Then
             Me.Close()
         End If
     End Sub
