@@ -7,7 +7,7 @@ Partial Public NotInheritable Class BandLayoutReport
     Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
     Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
     Friend WithEvents DetailReport As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents NestedDetail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents ReportControlTwo As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents Table As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents TableRow As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents TableCell As DevExpress.XtraReports.UI.XRTableCell
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class BandLayoutReport
     Friend WithEvents Line As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents LabelThree As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents LabelFour As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents LabelFive As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents TitleLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents LabelSix As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents LabelSeven As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents LabelEight As DevExpress.XtraReports.UI.XRLabel

@@ -18,23 +18,23 @@ Partial NotInheritable Class BandedReport2
     'Required by the XtraReport designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents _detailBand As DevExpress.XtraReports.UI.DetailBand
-    Friend WithEvents _topMarginBand As DevExpress.XtraReports.UI.TopMarginBand
-    Friend WithEvents _bottomMarginBand As DevExpress.XtraReports.UI.BottomMarginBand
-    Friend WithEvents _reportHeaderBand As DevExpress.XtraReports.UI.ReportHeaderBand
-    Friend WithEvents _reportFooterBand As DevExpress.XtraReports.UI.ReportFooterBand
-    Friend WithEvents _nestedDetailReport As DevExpress.XtraReports.UI.DetailReportBand
-    Friend WithEvents _nestedDetailBand As DevExpress.XtraReports.UI.DetailBand
-    Friend WithEvents _headerTable As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents _headerTableRow As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents _headerCell1 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _headerCell2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetDetailBand1 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents GetTopMarginBand2 As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents GetBottomMarginBand3 As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents GetReportHeaderBand4 As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents GetReportFooterBand5 As DevExpress.XtraReports.UI.ReportFooterBand
+    Friend WithEvents GetNestedDetailReport As DevExpress.XtraReports.UI.DetailReportBand
+    Friend WithEvents GetNestedDetailBand As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents GetHeaderTable As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents GetHeaderTableRow As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents GetHeaderRowCellFifteen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellSixteen As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell3 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell4 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell5 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell6 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _headerCell7 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _groupHeaderBand As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents GetGroupHeaderBand17 As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents _groupTable As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents _groupTableRow As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents _groupCell1 As DevExpress.XtraReports.UI.XRTableCell
@@ -44,7 +44,7 @@ Partial NotInheritable Class BandedReport2
     Friend WithEvents _groupCell5 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _groupCell6 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _groupCell7 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents _groupFooterBand As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents GetGroupFooterBand27 As DevExpress.XtraReports.UI.GroupFooterBand
     Friend WithEvents _secondGroupHeaderBand As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents _secondGroupFooterBand As DevExpress.XtraReports.UI.GroupFooterBand
     Friend WithEvents _groupTitleLabel As DevExpress.XtraReports.UI.XRLabel
@@ -78,7 +78,7 @@ Partial NotInheritable Class BandedReport2
     Friend WithEvents _reportRule2 As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents _reportLabel18 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents _reportLabel19 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents _pageFooterBand As DevExpress.XtraReports.UI.PageFooterBand
+    Friend WithEvents GetPageFooterBand61 As DevExpress.XtraReports.UI.PageFooterBand
     Friend WithEvents _pageInfo As DevExpress.XtraReports.UI.XRPageInfo
     Friend WithEvents _pageFooterLabel1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents _pageFooterLabel2 As DevExpress.XtraReports.UI.XRLabel
@@ -104,50 +104,50 @@ Partial NotInheritable Class BandedReport2
     Friend WithEvents _footerCell3 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _footerCell4 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents _footerCell5 As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderTopRule As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents HeaderBottomRule As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents GetHeaderTopRule As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents GetHeaderBottomRule As DevExpress.XtraReports.UI.XRLine
     Friend WithEvents HeaderTitleLabel As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents HeaderSubtitleLabel As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents HeaderSideRule As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents HeaderRowCellOne As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellTwo As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellThree As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellFour As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellFive As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellSix As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellSeven As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellEight As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellNine As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellTen As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellEleven As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellTwelve As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellThirteen As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderRowCellFourteen As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents HeaderFooterLabel As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents HeaderFooterNoteLabel As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents ItemCellOne As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellTwo As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellThree As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellFour As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellFive As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellSix As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellSeven As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellEight As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellNine As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemCellTen As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemTable As DevExpress.XtraReports.UI.XRTable
-    Friend WithEvents ItemTableRow As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents ItemRowCellOne As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellTwo As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellThree As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellFour As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellFive As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellSix As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellSeven As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellEight As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellNine As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents ItemRowCellTen As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents NestedGroupHeader As DevExpress.XtraReports.UI.GroupHeaderBand
-    Friend WithEvents NestedGroupFooter As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents GetHeaderSideRule As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents GetHeaderRowCellOne As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellTwo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellThree As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellFour As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellFive As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellSix As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellSeven As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellEight As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellNine As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellTen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellEleven As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellTwelve As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellThirteen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderRowCellFourteen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetHeaderFooterLabel As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GetHeaderFooterNoteLabel As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GetItemCellOne As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellTwo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellThree As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellFour As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellFive As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellSix As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellSeven As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellEight As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellNine As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemCellTen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemTable As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents GetItemTableRow As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents GetItemRowCellOne As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellTwo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellThree As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellFour As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellFive As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellSix As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellSeven As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellEight As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellNine As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetItemRowCellTen As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents GetNestedGroupHeader As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents GetNestedGroupFooter As DevExpress.XtraReports.UI.GroupFooterBand
     Friend WithEvents SecondDetailReport As DevExpress.XtraReports.UI.DetailReportBand
 End Class

@@ -14,7 +14,7 @@ Partial Class BatchProcessForm3
     Friend WithEvents _periodNoteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _periodApplyButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _periodHintLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _optionsGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _optionsGroup2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _optionsLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _optionsButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _optionsCaption As Label
@@ -42,7 +42,7 @@ Partial Class BatchProcessForm3
     Friend WithEvents _historyDetailGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _historyDetailButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _exportGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _exportButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _exportButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _recordsGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents _recordsView As DevExpress.XtraGrid.Views.Grid.GridView
@@ -66,5 +66,5 @@ Partial Class BatchProcessForm3
     Friend WithEvents _gridDetailButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridDetailEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _gridDetailLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _gridDetailClearButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _gridDetailClearButton2 As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -12,8 +12,8 @@ Partial Public NotInheritable Class ConfigurationForm3
     ''' </summary>
     Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
     Friend WithEvents _barButtonOpen As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _mainBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _statusBar As DevExpress.XtraBars.Bar
+    Friend WithEvents _mainBar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents _statusBar2 As DevExpress.XtraBars.Bar
     Friend WithEvents _barButtonClose As DevExpress.XtraBars.BarButtonItem
     ''' <summary>
     ''' BarManager places docked bars inside these four dock controls, so they must stay on the form
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class ConfigurationForm3
     Friend WithEvents _sizeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _dateEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _commentEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _dateLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _dateLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _categoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _categoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUpExtra2 As DevExpress.XtraEditors.LookUpEdit

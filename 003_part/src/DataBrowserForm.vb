@@ -10,107 +10,12 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' another control to one of these fields moves its handlers to the new instance and detaches
     ''' them from the old one.
     ''' </summary>
-    Friend WithEvents _barManager1 As DevExpress.XtraBars.BarManager
-    Friend WithEvents _bar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents _barButtonItem1 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem2 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem4 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _bar2 As DevExpress.XtraBars.Bar
-    Friend WithEvents _barButtonItem5 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem6 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _repositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents _barDockControl1 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barDockControl2 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barDockControl3 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barDockControl4 As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _barStaticItem1 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _repositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents _barStaticItem2 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _barStaticItem3 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _barStaticItem4 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents _barButtonItem7 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem8 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem9 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem10 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _tabControl1 As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _contextMenuStrip1 As ContextMenuStrip
-    Friend WithEvents _toolStripMenuItem1 As ToolStripMenuItem
-    Friend WithEvents _simpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _searchLookUpEdit1 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _lookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _simpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _lookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _tabPage1 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _tabPage2 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _groupControl1 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label1 As Label
-    Friend WithEvents _lookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _checkEdit1 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _lookUpEdit5 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _memoEdit1 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _labelControl5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateEdit1 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _labelControl6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _checkEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _memoEdit2 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _barSubItem As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButtonItem11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButtonItem12 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _tabPage3 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _barButtonItem13 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _lookUpEdit6 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpEdit7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _searchLookUpEdit2 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _labelControl30 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _timeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents _dateEdit4 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _labelControl31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton12 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton13 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl32 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl33 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton14 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _searchLookUpEdit3 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _gridView3 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _simpleButton16 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl35 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit14 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton17 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton18 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton19 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl36 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton20 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton21 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl37 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit16 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _memoEdit7 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _labelControl38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateEdit5 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _labelControl39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _comboBoxEdit2 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _comboBoxEdit3 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _simpleButton22 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton23 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _memoEdit8 As DevExpress.XtraEditors.MemoEdit
 
     ''' <summary>
     ''' Fields without initializers start as Nothing, 0 or False, and the constructor never sets

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class DataEntryForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _gridTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _gridTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _gridGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _gridPanel As DevExpress.XtraEditors.PanelControl
     Friend WithEvents _gridRefreshButton As DevExpress.XtraEditors.SimpleButton
@@ -59,5 +59,5 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents _expiryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _expiryTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _reportsMenuItem As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _reportButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _reportButtonItem2 As DevExpress.XtraBars.BarButtonItem
 End Class

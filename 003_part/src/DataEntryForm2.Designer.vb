@@ -38,10 +38,10 @@ Partial Class DataEntryForm2
     Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _descriptionTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _ownerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _noteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _noteLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _mainTabs As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents _generalTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _detailsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _detailsTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _notesMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents TextBox6 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _referenceLabel As DevExpress.XtraEditors.LabelControl
@@ -49,7 +49,7 @@ Partial Class DataEntryForm2
     Friend WithEvents _quantityLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _priceTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _priceLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _totalTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _totalTextEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _totalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _taxTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _taxLabel As DevExpress.XtraEditors.LabelControl

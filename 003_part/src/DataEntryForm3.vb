@@ -1,6 +1,8 @@
 Partial Public NotInheritable Class DataEntryForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private components As System.ComponentModel.IContainer
+
     Friend WithEvents CodeBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NameBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents AddressBox As DevExpress.XtraEditors.TextEdit

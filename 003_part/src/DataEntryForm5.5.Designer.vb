@@ -1,7 +1,7 @@
 Partial NotInheritable Class DataEntryForm5
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _label68 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _label682 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUp20 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label69 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button32 As DevExpress.XtraEditors.SimpleButton

@@ -88,66 +88,17 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _barButton10 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _lookUp5 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label13 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barButton11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _textEdit9 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit10 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label15 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barButton12 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton13 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _textEdit11 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit12 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit14 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _button6 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp6 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button7 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label21 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp7 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button8 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label22 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp8 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _textEdit15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _picture1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _button9 As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
     ''' This dialog is one instance reused for every file pick, so its file name and filter carry
     ''' over between calls unless they are reset. Any ShowDialog result other than DialogResult.OK
     ''' means no file was chosen.
     ''' </summary>
-    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents _tabControl As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _tabPage1 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _tabPage2 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _group1 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _panel1 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents _button10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button12 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _grid1 As DevExpress.XtraGrid.GridControl
     ''' <summary>
     ''' Row handles in a grid view follow the view's current sorting, grouping and filtering, not
     ''' the order of the data source. After the user sorts or filters, a row handle no longer equals
     ''' a data source index, so convert it through the view, for example with GetDataRow, before
     ''' touching the underlying data.
     ''' </summary>
-    Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _tabPage3 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _group2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _panel2 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents _button13 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button14 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _grid2 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _button16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _barButton14 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label24 As DevExpress.XtraEditors.LabelControl
@@ -207,130 +158,18 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _textEdit20 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label34 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label35 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _group3 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label36 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label37 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit4 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _barSub5 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton24 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _label40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit23 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _checkEdit5 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _barSub6 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton25 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _lookUp13 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button23 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label41 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit6 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit24 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label42 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit25 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label43 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _button24 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _checkEdit7 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label44 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
     ''' <summary>
     ''' A SearchLookUpEdit shows its dropdown list through a GridView. The popup's columns and
     ''' search behaviour are set on that view, not on the editor itself.
     ''' </summary>
-    Friend WithEvents _gridView3 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _button25 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _barButton26 As DevExpress.XtraBars.BarButtonItem
     ''' <summary>
     ''' A check item flips its Checked state on each click. Code that reacts to that state should
     ''' read Checked, not count clicks.
     ''' </summary>
-    Friend WithEvents _barCheck1 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents _barSub7 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton27 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _checkEdit8 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit9 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit10 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _tabPage6 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _lookUp14 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button26 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label45 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp15 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button27 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label46 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp16 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button28 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label47 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit26 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label48 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label49 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit27 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _lookUp17 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button29 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label50 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp18 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button30 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label51 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit11 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit12 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit13 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label52 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit28 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label53 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit29 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit30 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label54 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit31 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label55 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit32 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label56 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit33 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label57 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit34 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label58 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit35 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label59 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _picture3 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _button31 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit36 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label60 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit37 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label61 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label62 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit38 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label63 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit39 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label64 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit40 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit41 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label65 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit14 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _dateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _label66 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barSub8 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _barButton28 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton29 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton30 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton31 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton32 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton33 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton34 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barButton35 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _textEdit42 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label67 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp19 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _group4 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label70 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit43 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _button33 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _lookUp21 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label71 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group5 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _checkEdit15 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit44 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label72 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barButton36 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label73 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit45 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label74 As DevExpress.XtraEditors.LabelControl
@@ -340,19 +179,14 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _textEdit47 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label76 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _barButton37 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _button34 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit48 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label77 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label78 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _picture4 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _picture5 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _label79 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp22 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _checkEdit16 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _barButton39 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label83 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _barButton42 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _button43 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button44 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _tabPage7 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _textEdit50 As DevExpress.XtraEditors.TextEdit
@@ -364,35 +198,13 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _lookUp25 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label87 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUp26 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label88 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _button45 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button46 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit52 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label89 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit53 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label90 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit54 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label91 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _dateEdit3 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _label92 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _dateEdit4 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _label93 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit55 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label94 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit56 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label95 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit57 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label96 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit58 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label97 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit59 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label98 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group7 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _checkEdit17 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _lookUp27 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label99 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp28 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label100 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label101 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memo3 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _checkEdit18 As DevExpress.XtraEditors.CheckEdit
@@ -404,46 +216,7 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _barButton45 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _checkEdit21 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _picture6 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _button47 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit60 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label102 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barButton46 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _label103 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit61 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _lookUp29 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button48 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label104 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp30 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button49 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label105 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp31 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _button50 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label106 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateEdit5 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _label107 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateEdit6 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _label108 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _button51 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button52 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button53 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _barButton47 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _checkEdit22 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label109 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp32 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _checkEdit23 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit62 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label110 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit24 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit63 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label111 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _button54 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _button55 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _label112 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit64 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _barButton48 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _label113 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label114 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit65 As DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
     ''' Boolean fields start False, so each flag in this class reads False until code sets it.

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents newItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents refreshItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents totalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents categoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents categoryLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents menuItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents printItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents enabledCheck As DevExpress.XtraEditors.CheckEdit

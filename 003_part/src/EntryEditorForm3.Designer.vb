@@ -14,13 +14,13 @@ Partial NotInheritable Class EntryEditorForm3
     Friend WithEvents _categoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _resetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _nameTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _startDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _regionLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _regionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _dateLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _startDateEdit2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _regionLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _regionLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _dateLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _searchButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _statusLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _statusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _statusLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _codeTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _detailGroup As DevExpress.XtraEditors.GroupControl
@@ -44,14 +44,14 @@ Partial NotInheritable Class EntryEditorForm3
     Friend WithEvents _rateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _listGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _itemSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _itemGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _itemGridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _partSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _partGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _quantityTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _quantityLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _totalLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _totalLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _totalTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _taxLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _taxLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _discountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _shippingLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _shippingTextEdit As DevExpress.XtraEditors.TextEdit

@@ -5,8 +5,8 @@ Imports DevExpress.XtraEditors.Repository
 Partial Public NotInheritable Class GridForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _deleteItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _folderItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetDeleteButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetPreviewButton As DevExpress.XtraBars.BarButtonItem
 
     Private _seventhLookUpRepository As RepositoryItemLookUpEdit
     Private _tenthLookUpRepository As RepositoryItemLookUpEdit

@@ -23,111 +23,111 @@ Partial Public NotInheritable Class GridForm4
     Dim RepositoryItemTextEdit1 As RepositoryItemTextEdit
     Dim xWriteReportProccess As Boolean
 
-    Friend WithEvents DataView As GridView
-    Friend WithEvents DataGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents FilterCheckItem As BarCheckItem
-    Friend WithEvents GroupCheckItem As BarCheckItem
-    Friend WithEvents BarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents GetDataView As GridView
+    Friend WithEvents GetDataGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GetFilterCheckItem As BarCheckItem
+    Friend WithEvents GetGroupCheckItem As BarCheckItem
+    Friend WithEvents GetBarManager As DevExpress.XtraBars.BarManager
 
 
     Private Sub ConfigureColumns(ByVal view As GridView)
       Try
 
-         DataView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+         GetDataView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
 
-         DataView.Columns(CallerVerifier.GetString2(-1144249907)).Width = 200
-         DataView.Columns(CallerVerifier.GetString2(-1144249874)).Width = 80
-         DataView.Columns(CallerVerifier.GetString2(-1144235068)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144249907)).Width = 200
+         GetDataView.Columns(CallerVerifier.GetString2(-1144249874)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235068)).Width = 80
 
-         DataView.Columns(CallerVerifier.GetString2(-1144235139)).Width = 180
-         DataView.Columns(CallerVerifier.GetString2(-1144123356)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1144234964)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1144234504)).Width = 80
-         DataView.Columns(CallerVerifier.GetString2(-1144234168)).Width = 80
-         DataView.Columns(CallerVerifier.GetString2(-1144234482)).Width = 80
-         DataView.Columns(CallerVerifier.GetString2(-1144234065)).Width = 80
-         DataView.Columns(CallerVerifier.GetString2(-1144034262)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1144234805)).Width = 110
-         DataView.Columns(CallerVerifier.GetString2(-1144234385)).Width = 90
-         DataView.Columns(CallerVerifier.GetString2(-1144236765)).Width = 80
-         DataView.Columns(CallerVerifier.GetString2(-1144250294)).Width = 90
-         DataView.Columns(CallerVerifier.GetString2(-1144234641)).Width = 60
-         DataView.Columns(CallerVerifier.GetString2(-1144235991)).Width = 60
-         DataView.Columns(CallerVerifier.GetString2(-1144234881)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1144234869)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1144234812)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1144231770)).Width = 70
-         DataView.Columns(CallerVerifier.GetString2(-1143998369)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235139)).Width = 180
+         GetDataView.Columns(CallerVerifier.GetString2(-1144123356)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234964)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234504)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234168)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234482)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234065)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144034262)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234805)).Width = 110
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234385)).Width = 90
+         GetDataView.Columns(CallerVerifier.GetString2(-1144236765)).Width = 80
+         GetDataView.Columns(CallerVerifier.GetString2(-1144250294)).Width = 90
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234641)).Width = 60
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235991)).Width = 60
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234881)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234869)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234812)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1144231770)).Width = 70
+         GetDataView.Columns(CallerVerifier.GetString2(-1143998369)).Width = 70
 
-         GridHelper.MakeColumnHeaderBold(DataView, CallerVerifier.GetString2(-1144249907))
+         GridHelper.MakeColumnHeaderBold(GetDataView, CallerVerifier.GetString2(-1144249907))
 
-         DataView.Columns(CallerVerifier.GetString2(-1144249874)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1143130578))
-         GridHelper.MakeColumnHeaderBold(DataView, CallerVerifier.GetString2(-1144249874))
-         DataView.Columns(CallerVerifier.GetString2(-1144234168)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1144234158))
-         DataView.Columns(CallerVerifier.GetString2(-1144234964)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1143130113))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144249874)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1143130578))
+         GridHelper.MakeColumnHeaderBold(GetDataView, CallerVerifier.GetString2(-1144249874))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234168)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1144234158))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234964)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1143130113))
          ' This single editor is shared by every quantity column below. It is added to
          ' RepositoryItems so that the grid holds it alongside its columns.
          RepositoryItemTextEdit1 = GridHelper.CreatePrecisionTextEdit(FormLauncher.QuantityPrecision, FormLauncher.QuantityPrecision)
-         DataGrid.RepositoryItems.Add(RepositoryItemTextEdit1)
+         GetDataGrid.RepositoryItems.Add(RepositoryItemTextEdit1)
 
          ' Each column gets both a display format and the shared editor at the same precision, so
          ' typed and shown values round alike.
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144234504), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144234504)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144234504), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234504)).ColumnEdit = RepositoryItemTextEdit1
 
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144123356), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144123356)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144123356), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144123356)).ColumnEdit = RepositoryItemTextEdit1
 
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144234881), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144234881)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144234881), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234881)).ColumnEdit = RepositoryItemTextEdit1
 
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144234869), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144234869)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144234869), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234869)).ColumnEdit = RepositoryItemTextEdit1
 
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144234812), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144234812)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144234812), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234812)).ColumnEdit = RepositoryItemTextEdit1
 
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144231770), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144231770)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144231770), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144231770)).ColumnEdit = RepositoryItemTextEdit1
 
-         GridHelper.FormatNumericColumnDecimals(DataView, CallerVerifier.GetString2(-1144234964), FormLauncher.QuantityPrecision)
-         DataView.Columns(CallerVerifier.GetString2(-1144234964)).ColumnEdit = RepositoryItemTextEdit1
+         GridHelper.FormatNumericColumnDecimals(GetDataView, CallerVerifier.GetString2(-1144234964), FormLauncher.QuantityPrecision)
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234964)).ColumnEdit = RepositoryItemTextEdit1
 
          ' Each visibility flag comes from a stored setting with False as the fallback. A stored
          ' value that CBool cannot convert throws, and that stops all the lines after it,
          ' including the widths and tooltip set below.
-         DataView.Columns(CallerVerifier.GetString2(-1144234964)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127665), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235991)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127602), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234641)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127560), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144250294)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128042), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234805)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128064), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234385)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127979), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234065)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112180), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234881)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127995), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234869)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127948), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234812)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127964), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234964)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127665), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235991)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127602), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234641)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127560), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144250294)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128042), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234805)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128064), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234385)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127979), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234065)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112180), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234881)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127995), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234869)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127948), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234812)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127964), False))
          ' These columns get only a visibility flag here. Their other settings come from the
          ' layout applied at load.
-         DataView.Columns(CallerVerifier.GetString2(-1143130238)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127844), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234504)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112108), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235486)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127838), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235369)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111887), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235264)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111897), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235058)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111791), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235662)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111807), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144235892)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111694), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234482)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111701), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144234168)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112155), False))
-         DataView.Columns(CallerVerifier.GetString2(-1144236765)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128004), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1143130238)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127844), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234504)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112108), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235486)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143127838), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235369)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111887), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235264)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111897), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235058)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111791), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235662)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111807), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235892)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111694), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234482)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143111701), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144234168)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112155), False))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144236765)).Visible = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128004), False))
          ' These widths are set after the visibility flags. A failure in any flag above leaves
          ' these columns at their layout widths.
-         DataView.Columns(CallerVerifier.GetString2(-1144233979)).Width = 90
-         DataView.Columns(CallerVerifier.GetString2(-1144231981)).Width = 110
-         DataView.Columns(CallerVerifier.GetString2(-1144232081)).Width = 110
-         DataView.Columns(CallerVerifier.GetString2(-1144232159)).Width = 110
-         DataView.Columns(CallerVerifier.GetString2(-1144232469)).Width = 110
+         GetDataView.Columns(CallerVerifier.GetString2(-1144233979)).Width = 90
+         GetDataView.Columns(CallerVerifier.GetString2(-1144231981)).Width = 110
+         GetDataView.Columns(CallerVerifier.GetString2(-1144232081)).Width = 110
+         GetDataView.Columns(CallerVerifier.GetString2(-1144232159)).Width = 110
+         GetDataView.Columns(CallerVerifier.GetString2(-1144232469)).Width = 110
 
-         DataView.Columns(CallerVerifier.GetString2(-1144235662)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1144235699))
+         GetDataView.Columns(CallerVerifier.GetString2(-1144235662)).ToolTip = TranslationModule.Translate(CallerVerifier.GetString2(-1144235699))
 
       Catch ex As Exception
          ' The error is reported and not rethrown, so the form opens with whatever settings were
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class GridForm4
          _dataSourceText = DataAccess.JoinNonEmpty(_cacheFilePath, _cacheFolderPath, _keyColumnName)
          LoadData()
          ' The layout is applied after the data source is bound, so the columns it targets exist.
-         GridHelper.ApplyColumnLayout(DataView, _filter, _keyColumns)
+         GridHelper.ApplyColumnLayout(GetDataView, _filter, _keyColumns)
          ' There is one blank entry per key column. Both lists must be created after
          ' ApplyColumnLayout so that the count matches _keyColumns.
          _lookupValues = DataAccess.CreateBlankStrings(_keyColumns.Count)
@@ -212,12 +212,12 @@ Partial Public NotInheritable Class GridForm4
          ' ConfigureColumns looks up columns by name, so it must run after LoadData and
          ' ApplyColumnLayout. If a name is missing, the lookup yields Nothing, and the first
          ' failing line skips every later setting in that method.
-         ConfigureColumns(DataView)
+         ConfigureColumns(GetDataView)
          ' This forces the grid to build its rows, so FocusRowByValue has rows to search.
-         DataGrid.ForceInitialize()
+         GetDataGrid.ForceInitialize()
          ' Focus is moved only when _defaultValue differs from the value compared here. Otherwise
          ' the grid keeps its first row.
-         If _defaultValue <> CallerVerifier.GetString2(-1144004860) Then GridHelper.FocusRowByValue(DataView, _defaultValue, _initialFocusValue)
+         If _defaultValue <> CallerVerifier.GetString2(-1144004860) Then GridHelper.FocusRowByValue(GetDataView, _defaultValue, _initialFocusValue)
 
       Catch ex As Exception
          ' Load errors are shown rather than rethrown, so the form stays open with whatever was
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class GridForm4
          GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
       Finally
          ' This runs in Finally, so the form is still translated when loading fails partway.
-         TranslationModule.TranslateForm(Me, BarManager, Nothing)
+         TranslationModule.TranslateForm(Me, GetBarManager, Nothing)
 
       End Try
    End Sub
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class GridForm4
          xWriteReportProccess = True
          ' If the fill throws, the empty Catch keeps the previous data source. Finally still
          ' closes the wait form.
-         DataGrid.DataSource = DataAccess2.FillDataTable(_dataSourceText, CallerVerifier.GetString2(-1144099859))
+         GetDataGrid.DataSource = DataAccess2.FillDataTable(_dataSourceText, CallerVerifier.GetString2(-1144099859))
          xWriteReportProccess = False
 
       Catch
@@ -274,26 +274,26 @@ Partial Public NotInheritable Class GridForm4
       Try
 
          Dim scripts As New List(Of String)
-         Dim selectedRows As Integer() = DataView.GetSelectedRows
+         Dim selectedRows As Integer() = GetDataView.GetSelectedRows
          For Each rowHandle As Integer In selectedRows
             ' Every statement is built with the key column value from this row, passed through
             ' ToSqlText so a quote inside the value cannot end the SQL literal early.
-            scripts.Add(CallerVerifier.GetString2(-1143129631) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144253922))
-            scripts.Add(CallerVerifier.GetString2(-1144253931) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-            scripts.Add(CallerVerifier.GetString2(-1143129638) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+            scripts.Add(CallerVerifier.GetString2(-1143129631) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144253922))
+            scripts.Add(CallerVerifier.GetString2(-1144253931) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+            scripts.Add(CallerVerifier.GetString2(-1143129638) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
 
             ' DataAccess.IsDirty is read once per row. When it is False, each row gets eight more
             ' statements, so the list grows by eleven statements per row instead of three.
             If Not DataAccess.IsDirty Then
-               scripts.Add(CallerVerifier.GetString2(-1144253581) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-               scripts.Add(CallerVerifier.GetString2(-1144253635) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-               scripts.Add(CallerVerifier.GetString2(-1144253187) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-               scripts.Add(CallerVerifier.GetString2(-1144253256) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253581) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253635) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253187) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253256) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
                ' The key value is used twice in this statement. Both uses must stay escaped.
-               scripts.Add(CallerVerifier.GetString2(-1144253338) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144253406) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-               scripts.Add(CallerVerifier.GetString2(-1144253432) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-               scripts.Add(CallerVerifier.GetString2(-1144252940) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
-               scripts.Add(CallerVerifier.GetString2(-1144253004) & ToSqlText(DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253338) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144253406) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253432) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144252940) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
+               scripts.Add(CallerVerifier.GetString2(-1144253004) & ToSqlText(GetDataView.GetRowCellValue(rowHandle, GetDataView.Columns(CallerVerifier.GetString2(-1144101327)))) & CallerVerifier.GetString2(-1144100262))
             End If
 
 
@@ -312,22 +312,22 @@ Partial Public NotInheritable Class GridForm4
    End Sub
 
    Private Sub PrintPreview(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
-      DataView.ShowPrintPreview()
+      GetDataView.ShowPrintPreview()
 
    End Sub
 
    Private Sub ToggleFindPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
-      If FilterCheckItem.Checked Then
-         DataView.OptionsFind.AllowFindPanel = True
+      If GetFilterCheckItem.Checked Then
+         GetDataView.OptionsFind.AllowFindPanel = True
          ' AlwaysVisible is set together with AllowFindPanel. While AlwaysVisible is True,
          ' HideFindPanel cannot close the panel.
-         DataView.OptionsFind.AlwaysVisible = True
-         DataView.ShowFindPanel()
+         GetDataView.OptionsFind.AlwaysVisible = True
+         GetDataView.ShowFindPanel()
       Else
-         DataView.OptionsFind.AllowFindPanel = False
+         GetDataView.OptionsFind.AllowFindPanel = False
          ' AlwaysVisible must be cleared for the HideFindPanel call after it to take effect.
-         DataView.OptionsFind.AlwaysVisible = False
-         DataView.HideFindPanel()
+         GetDataView.OptionsFind.AlwaysVisible = False
+         GetDataView.HideFindPanel()
 
       End If
 
@@ -336,16 +336,16 @@ Partial Public NotInheritable Class GridForm4
    Private Sub ToggleAutoFilterRow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
 
       ' The filter row follows the check item directly, with no other state kept.
-      DataView.OptionsView.ShowAutoFilterRow = GroupCheckItem.Checked
+      GetDataView.OptionsView.ShowAutoFilterRow = GetGroupCheckItem.Checked
 
    End Sub
 
    Private Sub CommitEdits(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
       ' This pushes the value from any open in-place editor into the row before it is validated.
-      DataView.CloseEditor()
+      GetDataView.CloseEditor()
       ' UpdateCurrentRow returns False when row validation fails. In that case nothing is saved
       ' and the row stays in edit.
-      If DataView.UpdateCurrentRow Then
+      If GetDataView.UpdateCurrentRow Then
          SaveChanges(True)
       End If
    End Sub

@@ -7,13 +7,13 @@ Partial Public NotInheritable Class GridForm4
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents _editItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _itemButtonSixteenth As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _itemButtonSeventeenth As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _exportItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _itemButtonNineteenth As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _contextMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _itemButtonTwentieth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetEditButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetNewButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSortButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetExportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetContextMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSortAscButton As DevExpress.XtraBars.BarButtonItem
 
     Private _lookUpEditor As DevExpress.XtraEditors.LookUpEdit
     ''' <summary>

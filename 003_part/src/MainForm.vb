@@ -7,6 +7,8 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private _components As System.ComponentModel.IContainer
+
     Friend WithEvents OptionCheckSix As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents GetGroupLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents GetDetailsLabel As DevExpress.XtraEditors.LabelControl

@@ -1,79 +1,82 @@
 Partial Public NotInheritable Class PaymentSettingsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
-    Friend WithEvents _topBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _leftBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _bottomBar As DevExpress.XtraBars.Bar
-    Friend WithEvents _firstButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _secondButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _topDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _bottomDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _rightDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents _behaviorManager As DevExpress.Utils.Behaviors.BehaviorManager
-    Friend WithEvents _tabControl As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents _firstTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _firstGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _firstGroupButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _secondGroupButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstGroupLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdGroupButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstGroupTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _secondGroupTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _secondGroupLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdGroupTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _thirdGroupLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fourthGroupTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _fourthGroupLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _secondTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _secondTabMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _thirdTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _thirdTabGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _thirdTabTextBox1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _thirdTabTextBox2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _thirdTabLabel1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdTabLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _thirdTabTextBox3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _thirdTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdTabTextBox4 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _fourthTabGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _fourthTabMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _fourthTabLabel1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fourthTabSpin1 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _fourthTabTextBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetBarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents GetBar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents GetBar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents GetBar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents GetBarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetBarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetBarDockControl2 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetBarDockControl3 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetBarDockControl4 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetOpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GetBehaviorManager As DevExpress.Utils.Behaviors.BehaviorManager
+    Friend WithEvents GetXtraTabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents GetXtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetGroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetSimpleButton24 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetSimpleButton25 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLabelControl29 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextEdit28 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit29 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit30 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl31 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit31 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl32 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetXtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetMemoEdit2 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetXtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetGroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetTextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetGroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetMemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetLabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSpinEdit3 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetTextEdit33 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _fourthTabLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _fourthTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fourthTabTextBox2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _fourthTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fourthTabTextBox3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit34 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextEdit35 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _fourthTabLabel4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fourthTabButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fourthTabButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fifthTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _fifthTabGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _fifthTabTextBox1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _fifthTabTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSimpleButton19 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetSimpleButton20 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetXtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetGroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetTextEdit36 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit37 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _fifthTabLabel1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _fifthTabLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fifthTabButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fifthTabTextBox3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSimpleButton21 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextEdit38 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _fifthTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fifthTabTextBox4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit39 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _sixthTabGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _sixthTabButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _sixthTabButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _sixthTabLabel1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sixthTabSpin1 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _sixthTabTextBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSpinEdit4 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetTextEdit40 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _sixthTabLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _sixthTabLabel3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sixthTabTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit41 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _sixthTabButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _sixthTabTextBox3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit42 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _sixthTabLabel4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _seventhTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetXtraTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _seventhTabGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetTextEdit43 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit44 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit45 As DevExpress.XtraEditors.TextEdit
 End Class

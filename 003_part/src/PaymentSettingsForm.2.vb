@@ -4,35 +4,35 @@ Imports Newtonsoft.Json
 Partial Public NotInheritable Class PaymentSettingsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents ClientId As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents timeEndViva As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents accessToken As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BtnVivaAuthenticate As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtEndpointMerchant As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BtnSelectVivaClientId As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CustomerNexi As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents hmeromhniaptwmatos As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TokenAccessNexi As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BtnNexiAuth As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TokenRefreshNexi As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents UPasswordNexi As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents BtnOpenSectionSix As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents BtnClearNexiCredentials As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtUsernameNexi As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl29 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents txtPasswordNexi As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents BtnResetNexiDefaults As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtnexiEndpoint As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents cboVersion As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetTextEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSimpleButton7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetGroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetTextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetSimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetGroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetSimpleButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetSimpleButton8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSimpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
 
     Private Sub PaymentSettingsForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
@@ -93,8 +93,8 @@ Partial Public NotInheritable Class PaymentSettingsForm
     ''' </summary>
     Private Sub FillVersionItems()
         Try
-            cboVersion.Properties.Items.Add("Nexi (N)")
-            cboVersion.Properties.Items.Add("Nexi (NS)")
+            GetComboBoxEdit1.Properties.Items.Add("Nexi (N)")
+            GetComboBoxEdit1.Properties.Items.Add("Nexi (NS)")
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Combobox Description Error! " & ex.Message.ToString(), 10000)
         End Try
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             If Not settings.Mellon Is Nothing Then
                 '' Mellon
                 Me.txtAnteipairos.Text = settings.Mellon.POS_Endpoint
-                Me.cboVersion.Text = settings.Mellon.Version
+                Me.GetComboBoxEdit1.Text = settings.Mellon.Version
 
                 Me.UsernameCustomerEpay.Text = settings.Mellon.POS_UsernameCustomer
                 Me.PasswordCustomerEpay.Text = settings.Mellon.POS_PasswordCustomer
@@ -153,13 +153,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
 
             '' Nexi
             If Not settings.Nexi Is Nothing Then
-                Me.TxtnexiEndpoint.Text = settings.Nexi.POS_Endpoint
-                Me.txtUsernameNexi.Text = settings.Nexi.POS_UsernameCustomer
-                Me.txtPasswordNexi.Text = settings.Nexi.POS_PasswordCustomer
-                Me._tenthTabSpin1.Value = settings.Nexi.POS_Timeout
-                Me.TokenAccessNexi.Text = settings.Nexi.POS_TokenAccessCustomer
-                Me.TokenRefreshNexi.Text = settings.Nexi.POS_TokenRefreshCustomer
-                Me.hmeromhniaptwmatos.Text = settings.Nexi.POS_TokenAccessCustomerTime
+                Me.GetTextEdit14.Text = settings.Nexi.POS_Endpoint
+                Me.GetTextEdit12.Text = settings.Nexi.POS_UsernameCustomer
+                Me.GetTextEdit13.Text = settings.Nexi.POS_PasswordCustomer
+                Me.GetSpinEdit2.Value = settings.Nexi.POS_Timeout
+                Me.GetTextEdit10.Text = settings.Nexi.POS_TokenAccessCustomer
+                Me.GetTextEdit11.Text = settings.Nexi.POS_TokenRefreshCustomer
+                Me.GetTextEdit9.Text = settings.Nexi.POS_TokenAccessCustomerTime
                 Me._ninthTabTextBox3.Text = settings.Nexi.POS_TokenRefreshCustomerTime
 
             End If
@@ -181,13 +181,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
             If Not settings.Viva Is Nothing Then
                 ' Viva has two endpoints, and the second goes to the merchant field. It uses a
                 ' client id and secret with a single access token and no refresh token.
-                Me._seventhTabTextBox3.Text = settings.Viva.POS_Endpoint
-                Me.TxtEndpointMerchant.Text = settings.Viva.POS_Endpoint2
-                Me.ClientId.Text = settings.Viva.POS_ClientId
-                Me._seventhTabTextBox2.Text = settings.Viva.POS_ClientSecret
-                Me._seventhTabSpin1.Value = settings.Viva.POS_Timeout
-                Me.accessToken.Text = settings.Viva.POS_AccessToken
-                Me.timeEndViva.Text = settings.Viva.POS_AccessTokenTime
+                Me.GetTextEdit16.Text = settings.Viva.POS_Endpoint
+                Me.GetTextEdit8.Text = settings.Viva.POS_Endpoint2
+                Me.GetTextEdit5.Text = settings.Viva.POS_ClientId
+                Me.GetTextEdit15.Text = settings.Viva.POS_ClientSecret
+                Me.GetSpinEdit1.Value = settings.Viva.POS_Timeout
+                Me.GetTextEdit7.Text = settings.Viva.POS_AccessToken
+                Me.GetTextEdit6.Text = settings.Viva.POS_AccessTokenTime
             End If
 
 

@@ -33,7 +33,7 @@ Partial NotInheritable Class RecordEditForm2
     Friend WithEvents _label5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text32 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label7 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _text4 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label8 As DevExpress.XtraEditors.LabelControl
@@ -63,5 +63,5 @@ Partial NotInheritable Class RecordEditForm2
     Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _gridView12 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

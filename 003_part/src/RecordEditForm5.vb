@@ -34,84 +34,22 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' control to one unhooks its Handles-clause handlers from the old control and hooks them to
     ''' the new one; assigning Nothing just unhooks them.
     ''' </summary>
-    Friend WithEvents BarManager2 As DevExpress.XtraBars.BarManager
-    Friend WithEvents Toolbar1 As DevExpress.XtraBars.Bar
-    Friend WithEvents ToolbarButton012 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarButton022 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarButton032 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarButton042 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Toolbar2 As DevExpress.XtraBars.Bar
-    Friend WithEvents ToolbarButton052 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarButton062 As DevExpress.XtraBars.BarButtonItem
     ''' <summary>
     ''' A repository item holds editor settings only. The value shown lives with the bar item or
     ''' grid cell that uses it, not in the repository item.
     ''' </summary>
-    Friend WithEvents RepoCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
     ''' <summary>
     ''' Bars managed by BarManager2 are hosted in these four dock controls, one for each edge of the
     ''' form.
     ''' </summary>
-    Friend WithEvents DockTop As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents DockBottom As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents DockLeft As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents DockRight As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents StaticItem1 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents RepoCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents StaticItem2 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents StaticItem3 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents StaticItem4 As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents ToolbarButton072 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarButton082 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents Label01 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SimpleButton01 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit01 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit02 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label03 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Label04 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' A LookUpEdit's EditValue holds the ValueMember key, not the displayed text. When nothing is
     ''' chosen, EditValue is Nothing or DBNull, so convert it only after checking.
     ''' </summary>
-    Friend WithEvents LookUp01 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents Label05 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GroupControl01 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Label06 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit03 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label07 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit04 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label08 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit05 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label09 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit06 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label10 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ToolbarButton092 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GroupControl02 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents TextEdit07 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit08 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit09 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label13 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit11 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit12 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label15 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GroupControl03 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Label16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit14 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Label19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUp02 As DevExpress.XtraEditors.LookUpEdit
     ''' <summary>
     ''' A SearchLookUpEdit shows and searches its dropdown rows in the GridView set as its popup
     ''' view, so dropdown columns are configured on that view.
     ''' </summary>
-    Friend WithEvents SearchLookUp01 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents GridView01 As DevExpress.XtraGrid.Views.Grid.GridView
     ''' <summary>
     ''' When the date is cleared, EditValue can be Nothing. Read it through a null check before

@@ -9,14 +9,14 @@ Partial Public NotInheritable Class ReportDesignerForm
     Friend WithEvents NewReportItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents OpenReportItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents SaveReportItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents SaveAllItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents RedoActionItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents PrintPreviewItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents PrintItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents UndoItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents RedoItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents EditMenu As DevExpress.XtraBars.BarSubItem
     Friend WithEvents CutItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents CopyItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents BoldItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents PasteItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents DeleteItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents SelectAllItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class ReportDesignerForm
     Friend WithEvents ForeColorItem As DevExpress.XtraReports.UserDesigner.CommandColorBarItem
     Friend WithEvents BackColorItem As DevExpress.XtraReports.UserDesigner.CommandColorBarItem
     Friend WithEvents AlignMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents AlignLeftItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents AlignCentersItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents AlignRightItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents AlignTopItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents SizeMenu As DevExpress.XtraBars.BarSubItem
@@ -42,30 +42,30 @@ Partial Public NotInheritable Class ReportDesignerForm
     Friend WithEvents CenterItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents ArrangeMenu As DevExpress.XtraBars.BarSubItem
     Friend WithEvents BringToFrontItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents InsertControlItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents InsertTableItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents AlignRightsItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents AlignToGridItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents UngroupItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents LockItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents UnlockItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents InsertSubreportItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents SizeToWidthItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents WindowMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents AlignTextLeftItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents HorizontalEqualItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents ZoomOutItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents ShowGridItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents SnapToGridItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents HelpMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ReportWizardItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents VerticalDecreaseItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents HelpItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents ContentsItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents SearchItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents ReportMenu As DevExpress.XtraBars.BarSubItem
     Friend WithEvents PreviewItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents RunItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents ScriptsItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents CenterVerticallyItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents PageSetupItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents DataMenu As DevExpress.XtraBars.BarSubItem
     Friend WithEvents BindingItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents AboutItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents OrderFrontItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents ToolsSubMenu As DevExpress.XtraBars.BarSubItem
     Friend WithEvents CascadeItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     Friend WithEvents CustomizeItem As DevExpress.XtraReports.UserDesigner.CommandBarItem

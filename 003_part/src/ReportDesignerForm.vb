@@ -7,38 +7,38 @@ Partial Class ReportDesignerForm
     ''' them.
     ''' </summary>
     Friend WithEvents fontNameComboBox As DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox
-    Friend WithEvents alignmentBar As DevExpress.XtraReports.UserDesigner.DesignBar
-    Friend WithEvents secondaryBar As DevExpress.XtraReports.UserDesigner.DesignBar
-    Friend WithEvents statusItem As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents statusBar As DevExpress.XtraBars.Bar
-    Friend WithEvents barCommandItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
-    Friend WithEvents zoomBarItem As DevExpress.XtraReports.UserDesigner.XRZoomBarEditItem
-    Friend WithEvents secondRepositoryComboBox As DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox
+    Friend WithEvents LayoutToolbar As DevExpress.XtraReports.UserDesigner.DesignBar
+    Friend WithEvents GetSecondaryBar As DevExpress.XtraReports.UserDesigner.DesignBar
+    Friend WithEvents GetStatusItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents GetStatusBar As DevExpress.XtraBars.Bar
+    Friend WithEvents GetBarCommandItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
+    Friend WithEvents GetZoomBarItem As DevExpress.XtraReports.UserDesigner.XRZoomBarEditItem
+    Friend WithEvents GetSecondRepositoryComboBox As DevExpress.XtraReports.UserDesigner.DesignRepositoryItemComboBox
     Friend WithEvents rulerItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
     ''' <summary>
     ''' Bars can dock only along form edges that have one of these four dock controls.
     ''' </summary>
-    Friend WithEvents topDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents bottomDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents leftDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents rightDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents dockManager As DevExpress.XtraReports.UserDesigner.XRDesignDockManager
-    Friend WithEvents firstDockPanel As DevExpress.XtraBars.Docking.DockPanel
-    Friend WithEvents groupAndSortPanel As DevExpress.XtraReports.UserDesigner.GroupAndSortDockPanel
-    Friend WithEvents designContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
-    Friend WithEvents errorListPanel As DevExpress.XtraReports.UserDesigner.ErrorListDockPanel
-    Friend WithEvents errorListContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
-    Friend WithEvents outlinePanel As DevExpress.XtraBars.Docking.DockPanel
-    Friend WithEvents searchPanel As DevExpress.XtraBars.Docking.DockPanel
-    Friend WithEvents reportExplorerPanel As DevExpress.XtraReports.UserDesigner.ReportExplorerDockPanel
-    Friend WithEvents reportExplorerContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
-    Friend WithEvents fieldListPanel As DevExpress.XtraReports.UserDesigner.FieldListDockPanel
-    Friend WithEvents fieldListContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
-    Friend WithEvents fourthDockPanel As DevExpress.XtraBars.Docking.DockPanel
-    Friend WithEvents propertyGridPanel As DevExpress.XtraReports.UserDesigner.PropertyGridDockPanel
-    Friend WithEvents fifthDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
-    Friend WithEvents reportGalleryPanel As DevExpress.XtraReports.UserDesigner.ReportGalleryDockPanel
-    Friend WithEvents reportGalleryContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
+    Friend WithEvents GetTopDockControl As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetBottomDockControl As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetLeftDockControl As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetRightDockControl As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents GetDockManager As DevExpress.XtraReports.UserDesigner.XRDesignDockManager
+    Friend WithEvents GetFirstDockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents GetGroupAndSortPanel As DevExpress.XtraReports.UserDesigner.GroupAndSortDockPanel
+    Friend WithEvents GetDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
+    Friend WithEvents GetErrorListPanel As DevExpress.XtraReports.UserDesigner.ErrorListDockPanel
+    Friend WithEvents GetThirdDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
+    Friend WithEvents GetSecondDockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents GetThirdDockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents GetReportExplorerPanel As DevExpress.XtraReports.UserDesigner.ReportExplorerDockPanel
+    Friend WithEvents GetFourthDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
+    Friend WithEvents GetFieldListPanel As DevExpress.XtraReports.UserDesigner.FieldListDockPanel
+    Friend WithEvents GetSixthDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
+    Friend WithEvents GetFourthDockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents GetPropertyGridPanel As DevExpress.XtraReports.UserDesigner.PropertyGridDockPanel
+    Friend WithEvents GetFifthDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
+    Friend WithEvents GetReportGalleryPanel As DevExpress.XtraReports.UserDesigner.ReportGalleryDockPanel
+    Friend WithEvents GetSecondDesignContainer As DevExpress.XtraReports.UserDesigner.DesignControlContainer
 
     ''' <summary>
     ''' Load is raised once per form instance, before the window is first shown, so anything placed

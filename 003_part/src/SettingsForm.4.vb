@@ -51,7 +51,7 @@ Partial Public NotInheritable Class SettingsForm
             DatabaseEdit().Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142503503), String.Empty))
             ' _checkEnabled must already be assigned when this runs. If it is Nothing, this line
             ' throws and the fields after it stay empty.
-            _checkEnabled.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142447719), False))
+            UseSslCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142447719), False))
             KeepAliveCheck().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142498354), False))
             ShowTipsCheck().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142152181), False))
 

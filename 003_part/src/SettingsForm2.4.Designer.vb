@@ -1,7 +1,7 @@
 Partial Class SettingsForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _barButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _barButtonItem32 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _groupControl16 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label27 As System.Windows.Forms.Label
     Friend WithEvents _label28 As System.Windows.Forms.Label

@@ -1,7 +1,7 @@
 Partial Class SettingsForm2
 	Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _barButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _barButtonItem52 As DevExpress.XtraBars.BarButtonItem
 
     Friend WithEvents _simpleButton32 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEdit68 As DevExpress.XtraEditors.TextEdit

@@ -141,7 +141,6 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents _checkEdit2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _textEdit11 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _lookUpEdit6 As DevExpress.XtraEditors.LookUpEdit
@@ -152,94 +151,12 @@ Partial Public NotInheritable Class SettingsForm2
     ''' unchecked.
     ''' </summary>
     Friend WithEvents _checkEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _tabPage7 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _groupControl11 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelControl17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit12 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit14 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _groupControl12 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _spinEdit5 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label9 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit16 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl21 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit17 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl22 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl13 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _spinEdit6 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit19 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _tabPage8 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _groupControl14 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _spinEdit7 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label11 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl25 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl26 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl15 As DevExpress.XtraEditors.GroupControl
     ''' <summary>
     ''' ColorEdit works with System.Drawing.Color. For storage as a number, ToArgb gives an Integer:
     ''' opaque red is &amp;HFFFF0000, which is -65536, and Color.FromArgb(-65536) restores it. A
     ''' restored colour does not compare equal to the named Color.Red, because Color equality also
     ''' compares the name, so compare ToArgb results instead.
     ''' </summary>
-    Friend WithEvents _colorEdit1 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label12 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit2 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit4 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _colorEdit3 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label14 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit5 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit6 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit7 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _colorEdit4 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit5 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label16 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit6 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label17 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit7 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label18 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit8 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label19 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit9 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label20 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit10 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label21 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit11 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label22 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit12 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label23 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit8 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _colorEdit13 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label24 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit14 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label25 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit15 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label26 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _tabPage9 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _labelControl27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl29 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit11 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label34 As System.Windows.Forms.Label
     Friend WithEvents _textEdit23 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _textEdit24 As DevExpress.XtraEditors.TextEdit
@@ -290,270 +207,22 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents _label44 As System.Windows.Forms.Label
     Friend WithEvents _lookUpEdit17 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _textEdit43 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl51 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _simpleButton8 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEdit44 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton9 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit45 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit46 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit47 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton12 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit48 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton13 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit49 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton14 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit50 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit51 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label45 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit18 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _simpleButton16 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit52 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl52 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl19 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelControl53 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton17 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit53 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl54 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton18 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit54 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl55 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton19 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit55 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl56 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton20 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit56 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl57 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton21 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit57 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl58 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton22 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit58 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl59 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton23 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit59 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl60 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton24 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit60 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl61 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton25 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit61 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl62 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton26 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit62 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label46 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton27 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit63 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl63 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton28 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit64 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl64 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton29 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit65 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label47 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton30 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit66 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl65 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton31 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit67 As DevExpress.XtraEditors.TextEdit
     ''' <summary>
     ''' A BarSubItem opens a drop-down of its own item links. Items reached only through it are
     ''' hidden until the drop-down is opened.
     ''' </summary>
-    Friend WithEvents _barSubItem1 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents _colorEdit26 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents _label62 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit18 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit10 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _label63 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit81 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl78 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit82 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl79 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label64 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton42 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit83 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _checkEdit19 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _tabPage13 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _checkEdit20 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _textEdit84 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl80 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit85 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl81 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton43 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _groupControl27 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label65 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit22 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _colorEdit27 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label66 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit28 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label67 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit29 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label68 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit21 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit11 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label69 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit86 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl82 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit87 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl83 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton44 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit88 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl84 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl28 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _textEdit89 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit90 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl85 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl86 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl87 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton45 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit91 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit92 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl88 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl29 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _textEdit93 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit94 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl89 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl90 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label70 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit23 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _checkEdit22 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _groupControl30 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _lookUpEdit24 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl91 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl92 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit25 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _simpleButton46 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit95 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl93 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton47 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _groupControl31 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label71 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit26 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _colorEdit30 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label72 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit31 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label73 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit32 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label74 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit23 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit12 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label75 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit96 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl94 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit97 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl95 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' Every SpinEdit in this run returns Decimal from Value. An integer setting needs an explicit
     ''' conversion, and CInt rounds 0.5 to the even neighbour, so 0.5 becomes 0 and 1.5 becomes 2.
     ''' </summary>
-    Friend WithEvents _spinEdit13 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit14 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit15 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit16 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit17 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit18 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit19 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit20 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit21 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit22 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit23 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit24 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit25 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit26 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _labelControl96 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit27 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit28 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit29 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit30 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit31 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit32 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit33 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit34 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit35 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit36 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit37 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit38 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit39 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit40 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit41 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit42 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit43 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _checkEdit24 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit25 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit26 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit27 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit28 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit29 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit30 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit31 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit32 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit44 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _labelControl97 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton48 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit98 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit99 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl98 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit100 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl99 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label76 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit27 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _spinEdit45 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label77 As System.Windows.Forms.Label
-    Friend WithEvents _spinEdit46 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label78 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit33 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit34 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _groupControl32 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelControl100 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl101 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit47 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit48 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label79 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit101 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _checkEdit35 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit36 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit49 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _labelControl102 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton49 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit102 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit50 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label80 As System.Windows.Forms.Label
-    Friend WithEvents _groupControl33 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _textEdit103 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl103 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit104 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl104 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _colorEdit33 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label81 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit37 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit51 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label82 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit105 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl105 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl34 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _textEdit106 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit107 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl106 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl107 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _simpleButton50 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _groupControl35 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _colorEdit34 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label83 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit35 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label84 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit36 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label85 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit38 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _spinEdit52 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label86 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit108 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl108 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit109 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl109 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton51 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupControl36 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _colorEdit37 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents _label87 As System.Windows.Forms.Label
@@ -561,7 +230,6 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents _label88 As System.Windows.Forms.Label
     Friend WithEvents _colorEdit39 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents _label89 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit39 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _spinEdit53 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _label90 As System.Windows.Forms.Label
     Friend WithEvents _textEdit110 As DevExpress.XtraEditors.TextEdit
@@ -586,278 +254,37 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents _textEdit113 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl112 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit114 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl113 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit115 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _textEdit116 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl114 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl115 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit117 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl116 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit118 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl117 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _groupControl38 As DevExpress.XtraEditors.GroupControl
     ''' <summary>
     ''' By default a ComboBoxEdit lets the user type text that is not in its Items list, so its
     ''' value may be any string, including one that matches no item.
     ''' </summary>
     Friend WithEvents _comboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _labelControl118 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _simpleButton54 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEdit119 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl119 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _groupControl39 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _textEdit120 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl120 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit121 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl121 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupControl40 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label96 As System.Windows.Forms.Label
     Friend WithEvents _spinEdit55 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _textEdit122 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl122 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit123 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl123 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton55 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _simpleButton56 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _tabPage14 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _groupControl41 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label97 As System.Windows.Forms.Label
-    Friend WithEvents _spinEdit56 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _textEdit124 As DevExpress.XtraEditors.TextEdit
     ''' <summary>
     ''' Same Color rules as _colorEdit1: persist ToArgb and compare by ToArgb, because a colour
     ''' rebuilt from a number is not equal to the named colour with the same ARGB value.
     ''' </summary>
-    Friend WithEvents _colorEdit43 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit44 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _textEdit125 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _colorEdit45 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label98 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit126 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit57 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit58 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _textEdit127 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit59 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit60 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _textEdit128 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit61 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label99 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit129 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _colorEdit46 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit47 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit48 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit49 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit50 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label100 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit51 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit52 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit53 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit54 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _colorEdit55 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label101 As System.Windows.Forms.Label
-    Friend WithEvents _label102 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit56 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label103 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit57 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label104 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit58 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label105 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit59 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label106 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit60 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label107 As System.Windows.Forms.Label
-    Friend WithEvents _groupControl42 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label108 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit130 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label109 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit131 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label110 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit132 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _groupControl43 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label111 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit133 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label112 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit134 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label113 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit135 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label114 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit136 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label115 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit137 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label116 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit138 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _groupControl44 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelControl124 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit62 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _labelControl125 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton57 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit139 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl126 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' Same free-text behaviour as _comboBoxEdit1: the value may not be one of the listed items
     ''' unless text editing is turned off.
     ''' </summary>
-    Friend WithEvents _comboBoxEdit2 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _checkEdit42 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label117 As System.Windows.Forms.Label
-    Friend WithEvents _label118 As System.Windows.Forms.Label
-    Friend WithEvents _spinEdit63 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _checkEdit43 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit44 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _checkEdit45 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _labelControl127 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit28 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label119 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit29 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl128 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl129 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _label120 As System.Windows.Forms.Label
-    Friend WithEvents _spinEdit64 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _textEdit140 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton58 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _groupControl45 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _label121 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit30 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _colorEdit61 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label122 As System.Windows.Forms.Label
-    Friend WithEvents _checkEdit46 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _colorEdit62 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label123 As System.Windows.Forms.Label
-    Friend WithEvents _colorEdit63 As DevExpress.XtraEditors.ColorEdit
-    Friend WithEvents _label124 As System.Windows.Forms.Label
-    Friend WithEvents _spinEdit65 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label125 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit141 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl130 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit142 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl131 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton59 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit143 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl132 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit66 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _labelControl133 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton60 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit144 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _tabPage15 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _groupControl46 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _spinEdit67 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label126 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton61 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit145 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit68 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label127 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton62 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit146 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit69 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label128 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton63 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit147 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit70 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label129 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton64 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit148 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit71 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label130 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton65 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit149 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit72 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label131 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton66 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit150 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit73 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label132 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton67 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit151 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit74 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit75 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label133 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton68 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit152 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label134 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton69 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit153 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label135 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit154 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label136 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit155 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _label137 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit156 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit76 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _spinEdit77 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _labelControl134 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl135 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl136 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit157 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _groupControl47 As DevExpress.XtraEditors.GroupControl
     ''' <summary>
     ''' Same rules as the other LookUpEdits: EditValue is the key, not the text, and an empty choice
     ''' can be Nothing or DBNull.Value.
     ''' </summary>
-    Friend WithEvents _lookUpEdit31 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl137 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit32 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _lookUpEdit33 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl138 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl139 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _barButtonItem6 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _textEdit158 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl140 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkEdit47 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _label138 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton70 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit159 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit78 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label139 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton71 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit160 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit161 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl141 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit79 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _label140 As System.Windows.Forms.Label
-    Friend WithEvents _simpleButton72 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit162 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _textEdit163 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl142 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit164 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl143 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _groupControl48 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelControl144 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl145 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit80 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _simpleButton73 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit165 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit81 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _simpleButton74 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit166 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl146 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelControl147 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _spinEdit82 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _simpleButton75 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit167 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _spinEdit83 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _simpleButton76 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit168 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton77 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl148 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit169 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _simpleButton78 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _labelControl149 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit34 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _label141 As System.Windows.Forms.Label
-    Friend WithEvents _textEdit170 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl150 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit35 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _labelControl151 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton79 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit171 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl152 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _textEdit172 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl153 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton80 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit173 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _labelControl154 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _simpleButton81 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _textEdit174 As DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
     ''' Holds a lookup key waiting to be applied. Class-level Dim makes this a Private field. A
