@@ -131,4 +131,372 @@ Partial Public NotInheritable Class BatchProcessForm3
         ' must not be skipped or moved inside the If.
         MyBase.Dispose(disposing)
     End Sub
+
+    ''' <summary>
+    ''' The designer's layout for this form is not in the source, only its control fields. This
+    ''' creates every declared control in the plainest layout that shows it: bars and bar items on
+    ''' the first bar manager, tab pages on their tab control, each grid view in its grid, menu
+    ''' items in their context menu, and the other controls in one scrolling flow panel.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me._startDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me._startDateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._endDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me._endDateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._periodLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._periodLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me._periodCaption = New Label()
+        Me._periodSpin = New DevExpress.XtraEditors.SpinEdit()
+        Me._periodUnitLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._periodNoteEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._periodNoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._periodApplyButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._periodHintLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._optionsGroup2 = New DevExpress.XtraEditors.GroupControl()
+        Me._optionsLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._optionsButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._optionsCaption = New Label()
+        Me._optionsSpin = New DevExpress.XtraEditors.SpinEdit()
+        Me._optionsValueLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._optionsLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me._optionsDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me._optionsDateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._optionsEndDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me._optionsEndDateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._optionsTotalCaption = New Label()
+        Me._optionsSearchEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._optionsSearchLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._optionsSpinTwo = New DevExpress.XtraEditors.SpinEdit()
+        Me._optionsCalculateButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._optionsResetButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._detailsTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me._detailsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._detailsSendButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._historyTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me._historyGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._historyClearButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._historyFilterGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._historyFilterButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._historyDetailGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._historyDetailButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._exportGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._exportButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me._gridTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me._recordsGrid = New DevExpress.XtraGrid.GridControl()
+        Me._recordsView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._gridContextMenu = New ContextMenuStrip()
+        Me._gridCopyMenuItem = New ToolStripMenuItem()
+        Me._gridPasteMenuItem = New ToolStripMenuItem()
+        Me._gridFilterGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._gridFilterButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._gridFilterCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._gridSortGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._gridSortCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._gridGroupCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._gridResetButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._gridOptionsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._gridOptionsButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._gridFooterGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._gridFooterCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._gridHeaderCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._gridSelectButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._gridDetailGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._gridDetailButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._gridDetailEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._gridDetailLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._gridDetailClearButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.gridDetailClearButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.footerTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.footerGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.footerCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerVisibleCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.footerLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.footerLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.footerBoldCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerItalicCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerUnderlineCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerStrikeCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerWrapCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerShrinkCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.footerTextLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.footerTextLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.themeGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.themeCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.themeDarkCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.themeApplyButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.themeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.themeResetButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.themeAccentCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.themeSaveButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.themeCancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.themeOpenButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.logClearButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.logDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.logDateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.logLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.logLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.NoteMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.MainTabControl = New DevExpress.XtraTab.XtraTabControl()
+        Me.GeneralTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.AdvancedTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.ConnectionGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.AutoSaveCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.BrowseButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ServerLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ServerLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.CredentialsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.TestConnectionButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.DatabaseLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DatabaseLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RefreshButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.SecurityTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.LoggingTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.LogGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.ClearLogButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExportButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.LogLevelLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LogLevelLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RetentionGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.PurgeButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ArchiveButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ArchiveLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ArchiveLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ScheduleGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.ScheduleButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.StartButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ScheduleLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ScheduleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.NotifyGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.NotifyButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.NotifyLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.NotifyLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RecipientsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.AddRecipientButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.RemoveRecipientButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.RecipientLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RecipientLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.ProgressGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.ProgressLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ShowProgressCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.ProgressLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.TitleTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.EnabledCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.OptionsGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.PathTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.PathLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.OpenPathButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.PathGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.UserTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.UserLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SelectUserButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.HintLabel = New System.Windows.Forms.Label()
+        Me.TimeoutSpin = New DevExpress.XtraEditors.SpinEdit()
+        Me.TimeoutUnitLabel = New System.Windows.Forms.Label()
+        Me.RetrySpin = New DevExpress.XtraEditors.SpinEdit()
+        Me.RetryGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.RetryHintLabel = New System.Windows.Forms.Label()
+        Me.PortTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.PortLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.PortSpin = New DevExpress.XtraEditors.SpinEdit()
+        Me.AdjustDatesButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ExpiryDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.SuspendLayout()
+        Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me._detailsTabPage, Me._historyTabPage, Me._gridTabPage, Me.footerTabPage, Me.GeneralTabPage, Me.AdvancedTabPage, Me.SecurityTabPage, Me.LoggingTabPage})
+        Me._recordsGrid.MainView = Me._recordsView
+        Me._recordsView.GridControl = Me._recordsGrid
+        Me._gridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._gridCopyMenuItem, Me._gridPasteMenuItem})
+        Me._startDateEdit.Name = "_startDateEdit"
+        Me._startDateLabel.Name = "_startDateLabel"
+        Me._endDateEdit.Name = "_endDateEdit"
+        Me._endDateLabel.Name = "_endDateLabel"
+        Me._periodLabel.Name = "_periodLabel"
+        Me._periodLookup.Name = "_periodLookup"
+        Me._periodCaption.Name = "_periodCaption"
+        Me._periodSpin.Name = "_periodSpin"
+        Me._periodUnitLabel.Name = "_periodUnitLabel"
+        Me._periodNoteEdit.Name = "_periodNoteEdit"
+        Me._periodNoteLabel.Name = "_periodNoteLabel"
+        Me._periodApplyButton.Name = "_periodApplyButton"
+        Me._periodHintLabel.Name = "_periodHintLabel"
+        Me._optionsGroup2.Name = "_optionsGroup2"
+        Me._optionsLabel.Name = "_optionsLabel"
+        Me._optionsButton.Name = "_optionsButton"
+        Me._optionsCaption.Name = "_optionsCaption"
+        Me._optionsSpin.Name = "_optionsSpin"
+        Me._optionsValueLabel.Name = "_optionsValueLabel"
+        Me._optionsLookup.Name = "_optionsLookup"
+        Me._optionsDateEdit.Name = "_optionsDateEdit"
+        Me._optionsDateLabel.Name = "_optionsDateLabel"
+        Me._optionsEndDateEdit.Name = "_optionsEndDateEdit"
+        Me._optionsEndDateLabel.Name = "_optionsEndDateLabel"
+        Me._optionsTotalCaption.Name = "_optionsTotalCaption"
+        Me._optionsSearchEdit.Name = "_optionsSearchEdit"
+        Me._optionsSearchLabel.Name = "_optionsSearchLabel"
+        Me._optionsSpinTwo.Name = "_optionsSpinTwo"
+        Me._optionsCalculateButton.Name = "_optionsCalculateButton"
+        Me._optionsResetButton.Name = "_optionsResetButton"
+        Me._detailsGroup.Name = "_detailsGroup"
+        Me._detailsSendButton.Name = "_detailsSendButton"
+        Me._historyGroup.Name = "_historyGroup"
+        Me._historyClearButton.Name = "_historyClearButton"
+        Me._historyFilterGroup.Name = "_historyFilterGroup"
+        Me._historyFilterButton.Name = "_historyFilterButton"
+        Me._historyDetailGroup.Name = "_historyDetailGroup"
+        Me._historyDetailButton.Name = "_historyDetailButton"
+        Me._exportGroup.Name = "_exportGroup"
+        Me._exportButton2.Name = "_exportButton2"
+        Me._gridFilterGroup.Name = "_gridFilterGroup"
+        Me._gridFilterButton.Name = "_gridFilterButton"
+        Me._gridFilterCheck.Name = "_gridFilterCheck"
+        Me._gridSortGroup.Name = "_gridSortGroup"
+        Me._gridSortCheck.Name = "_gridSortCheck"
+        Me._gridGroupCheck.Name = "_gridGroupCheck"
+        Me._gridResetButton.Name = "_gridResetButton"
+        Me._gridOptionsGroup.Name = "_gridOptionsGroup"
+        Me._gridOptionsButton.Name = "_gridOptionsButton"
+        Me._gridFooterGroup.Name = "_gridFooterGroup"
+        Me._gridFooterCheck.Name = "_gridFooterCheck"
+        Me._gridHeaderCheck.Name = "_gridHeaderCheck"
+        Me._gridSelectButton.Name = "_gridSelectButton"
+        Me._gridDetailGroup.Name = "_gridDetailGroup"
+        Me._gridDetailButton.Name = "_gridDetailButton"
+        Me._gridDetailEdit.Name = "_gridDetailEdit"
+        Me._gridDetailLabel.Name = "_gridDetailLabel"
+        Me._gridDetailClearButton2.Name = "_gridDetailClearButton2"
+        Me.gridDetailClearButton.Name = "gridDetailClearButton"
+        Me.footerGroup.Name = "footerGroup"
+        Me.footerCheck.Name = "footerCheck"
+        Me.footerVisibleCheck.Name = "footerVisibleCheck"
+        Me.footerButton.Name = "footerButton"
+        Me.footerLookup.Name = "footerLookup"
+        Me.footerLabel.Name = "footerLabel"
+        Me.footerBoldCheck.Name = "footerBoldCheck"
+        Me.footerItalicCheck.Name = "footerItalicCheck"
+        Me.footerUnderlineCheck.Name = "footerUnderlineCheck"
+        Me.footerStrikeCheck.Name = "footerStrikeCheck"
+        Me.footerWrapCheck.Name = "footerWrapCheck"
+        Me.footerShrinkCheck.Name = "footerShrinkCheck"
+        Me.footerTextLabel.Name = "footerTextLabel"
+        Me.footerTextLookup.Name = "footerTextLookup"
+        Me.themeGroup.Name = "themeGroup"
+        Me.themeCheck.Name = "themeCheck"
+        Me.themeDarkCheck.Name = "themeDarkCheck"
+        Me.themeApplyButton.Name = "themeApplyButton"
+        Me.themeLabel.Name = "themeLabel"
+        Me.themeResetButton.Name = "themeResetButton"
+        Me.themeAccentCheck.Name = "themeAccentCheck"
+        Me.themeSaveButton.Name = "themeSaveButton"
+        Me.themeCancelButton.Name = "themeCancelButton"
+        Me.themeOpenButton.Name = "themeOpenButton"
+        Me.logClearButton.Name = "logClearButton"
+        Me.logDateEdit.Name = "logDateEdit"
+        Me.logDateLabel.Name = "logDateLabel"
+        Me.logLookup.Name = "logLookup"
+        Me.logLabel.Name = "logLabel"
+        Me.NoteMemo.Name = "NoteMemo"
+        Me.ConnectionGroup.Name = "ConnectionGroup"
+        Me.AutoSaveCheck.Name = "AutoSaveCheck"
+        Me.BrowseButton.Name = "BrowseButton"
+        Me.ServerLookUp.Name = "ServerLookUp"
+        Me.ServerLabel.Name = "ServerLabel"
+        Me.CredentialsGroup.Name = "CredentialsGroup"
+        Me.TestConnectionButton.Name = "TestConnectionButton"
+        Me.DatabaseLookUp.Name = "DatabaseLookUp"
+        Me.DatabaseLabel.Name = "DatabaseLabel"
+        Me.RefreshButton.Name = "RefreshButton"
+        Me.LogGroup.Name = "LogGroup"
+        Me.ClearLogButton.Name = "ClearLogButton"
+        Me.ExportButton.Name = "ExportButton"
+        Me.LogLevelLookUp.Name = "LogLevelLookUp"
+        Me.LogLevelLabel.Name = "LogLevelLabel"
+        Me.RetentionGroup.Name = "RetentionGroup"
+        Me.PurgeButton.Name = "PurgeButton"
+        Me.ArchiveButton.Name = "ArchiveButton"
+        Me.ArchiveLookUp.Name = "ArchiveLookUp"
+        Me.ArchiveLabel.Name = "ArchiveLabel"
+        Me.ScheduleGroup.Name = "ScheduleGroup"
+        Me.ScheduleButton.Name = "ScheduleButton"
+        Me.StartButton.Name = "StartButton"
+        Me.ScheduleLookUp.Name = "ScheduleLookUp"
+        Me.ScheduleLabel.Name = "ScheduleLabel"
+        Me.NotifyGroup.Name = "NotifyGroup"
+        Me.NotifyButton.Name = "NotifyButton"
+        Me.CancelButton.Name = "CancelButton"
+        Me.NotifyLookUp.Name = "NotifyLookUp"
+        Me.NotifyLabel.Name = "NotifyLabel"
+        Me.RecipientsGroup.Name = "RecipientsGroup"
+        Me.AddRecipientButton.Name = "AddRecipientButton"
+        Me.RemoveRecipientButton.Name = "RemoveRecipientButton"
+        Me.RecipientLookUp.Name = "RecipientLookUp"
+        Me.RecipientLabel.Name = "RecipientLabel"
+        Me.ProgressBar.Name = "ProgressBar"
+        Me.ProgressGroup.Name = "ProgressGroup"
+        Me.ProgressLookUp.Name = "ProgressLookUp"
+        Me.ShowProgressCheck.Name = "ShowProgressCheck"
+        Me.ProgressLabel.Name = "ProgressLabel"
+        Me.CloseButton.Name = "CloseButton"
+        Me.TitleTextBox.Name = "TitleTextBox"
+        Me.TitleLabel.Name = "TitleLabel"
+        Me.EnabledCheck.Name = "EnabledCheck"
+        Me.OptionsGroup.Name = "OptionsGroup"
+        Me.PathTextBox.Name = "PathTextBox"
+        Me.PathLabel.Name = "PathLabel"
+        Me.OpenPathButton.Name = "OpenPathButton"
+        Me.PathGroup.Name = "PathGroup"
+        Me.UserTextBox.Name = "UserTextBox"
+        Me.UserLabel.Name = "UserLabel"
+        Me.SelectUserButton.Name = "SelectUserButton"
+        Me.HintLabel.Name = "HintLabel"
+        Me.TimeoutSpin.Name = "TimeoutSpin"
+        Me.TimeoutUnitLabel.Name = "TimeoutUnitLabel"
+        Me.RetrySpin.Name = "RetrySpin"
+        Me.RetryGroup.Name = "RetryGroup"
+        Me.RetryHintLabel.Name = "RetryHintLabel"
+        Me.PortTextBox.Name = "PortTextBox"
+        Me.PortLabel.Name = "PortLabel"
+        Me.PortSpin.Name = "PortSpin"
+        Me.AdjustDatesButton.Name = "AdjustDatesButton"
+        Me.ExpiryDateEdit.Name = "ExpiryDateEdit"
+        Me._recordsGrid.Name = "_recordsGrid"
+        Me.MainTabControl.Name = "MainTabControl"
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.AutoScroll = True
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._startDateEdit, Me._startDateLabel, Me._endDateEdit, Me._endDateLabel, Me._periodLabel, Me._periodLookup, _
+            Me._periodCaption, Me._periodSpin, Me._periodUnitLabel, Me._periodNoteEdit, Me._periodNoteLabel, Me._periodApplyButton, _
+            Me._periodHintLabel, Me._optionsGroup2, Me._optionsLabel, Me._optionsButton, Me._optionsCaption, Me._optionsSpin, _
+            Me._optionsValueLabel, Me._optionsLookup, Me._optionsDateEdit, Me._optionsDateLabel, Me._optionsEndDateEdit, Me._optionsEndDateLabel, _
+            Me._optionsTotalCaption, Me._optionsSearchEdit, Me._optionsSearchLabel, Me._optionsSpinTwo, Me._optionsCalculateButton, Me._optionsResetButton, _
+            Me._detailsGroup, Me._detailsSendButton, Me._historyGroup, Me._historyClearButton, Me._historyFilterGroup, Me._historyFilterButton, _
+            Me._historyDetailGroup, Me._historyDetailButton, Me._exportGroup, Me._exportButton2, Me._gridFilterGroup, Me._gridFilterButton, _
+            Me._gridFilterCheck, Me._gridSortGroup, Me._gridSortCheck, Me._gridGroupCheck, Me._gridResetButton, Me._gridOptionsGroup, _
+            Me._gridOptionsButton, Me._gridFooterGroup, Me._gridFooterCheck, Me._gridHeaderCheck, Me._gridSelectButton, Me._gridDetailGroup, _
+            Me._gridDetailButton, Me._gridDetailEdit, Me._gridDetailLabel, Me._gridDetailClearButton2, Me.gridDetailClearButton, Me.footerGroup, _
+            Me.footerCheck, Me.footerVisibleCheck, Me.footerButton, Me.footerLookup, Me.footerLabel, Me.footerBoldCheck, _
+            Me.footerItalicCheck, Me.footerUnderlineCheck, Me.footerStrikeCheck, Me.footerWrapCheck, Me.footerShrinkCheck, Me.footerTextLabel, _
+            Me.footerTextLookup, Me.themeGroup, Me.themeCheck, Me.themeDarkCheck, Me.themeApplyButton, Me.themeLabel, _
+            Me.themeResetButton, Me.themeAccentCheck, Me.themeSaveButton, Me.themeCancelButton, Me.themeOpenButton, Me.logClearButton, _
+            Me.logDateEdit, Me.logDateLabel, Me.logLookup, Me.logLabel, Me.NoteMemo, Me.ConnectionGroup, _
+            Me.AutoSaveCheck, Me.BrowseButton, Me.ServerLookUp, Me.ServerLabel, Me.CredentialsGroup, Me.TestConnectionButton, _
+            Me.DatabaseLookUp, Me.DatabaseLabel, Me.RefreshButton, Me.LogGroup, Me.ClearLogButton, Me.ExportButton, _
+            Me.LogLevelLookUp, Me.LogLevelLabel, Me.RetentionGroup, Me.PurgeButton, Me.ArchiveButton, Me.ArchiveLookUp, _
+            Me.ArchiveLabel, Me.ScheduleGroup, Me.ScheduleButton, Me.StartButton, Me.ScheduleLookUp, Me.ScheduleLabel, _
+            Me.NotifyGroup, Me.NotifyButton, Me.CancelButton, Me.NotifyLookUp, Me.NotifyLabel, Me.RecipientsGroup, _
+            Me.AddRecipientButton, Me.RemoveRecipientButton, Me.RecipientLookUp, Me.RecipientLabel, Me.ProgressBar, Me.ProgressGroup, _
+            Me.ProgressLookUp, Me.ShowProgressCheck, Me.ProgressLabel, Me.CloseButton, Me.TitleTextBox, Me.TitleLabel, _
+            Me.EnabledCheck, Me.OptionsGroup, Me.PathTextBox, Me.PathLabel, Me.OpenPathButton, Me.PathGroup, _
+            Me.UserTextBox, Me.UserLabel, Me.SelectUserButton, Me.HintLabel, Me.TimeoutSpin, Me.TimeoutUnitLabel, _
+            Me.RetrySpin, Me.RetryGroup, Me.RetryHintLabel, Me.PortTextBox, Me.PortLabel, Me.PortSpin, _
+            Me.AdjustDatesButton, Me.ExpiryDateEdit, Me._recordsGrid, Me.MainTabControl})
+        Me.Controls.Add(layout)
+        Me.Name = "BatchProcessForm3"
+        Me.ResumeLayout(False)
+    End Sub
 End Class

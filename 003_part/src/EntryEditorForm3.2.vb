@@ -68,4 +68,559 @@ Partial Public NotInheritable Class EntryEditorForm3
     Private _isLoading As Boolean = True
     Private _captionEdited As Boolean = False
 
+    ''' <summary>
+    ''' The designer's layout for this form is not in the source, only its control fields. This
+    ''' creates every declared control in the plainest layout that shows it: bars and bar items on
+    ''' the first bar manager, tab pages on their tab control, each grid view in its grid, menu
+    ''' items in their context menu, and the other controls in one scrolling flow panel.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me._lineUnitLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lineQuantityTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._linePriceLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._linePriceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineTotalTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineTaxTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineTaxLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lineDiscountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineDiscountLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lineWeightTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineVolumeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineReferenceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lineDueTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineOwnerLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lineExtraTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._footerTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerNoteTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerAmountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerTaxTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerTotalTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerDiscountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerShippingTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerRateTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerQuantityTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerWeightTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerVolumeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerDueTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerExtraTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerRefTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerCurrencyTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerUnitTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerOwnerTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerStatusTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerTypeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._footerRegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._footerRegionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._footerPeriodTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._headerGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._headerTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PrimaryEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.HeaderCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.NoteEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.HeaderLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SubtitleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.FooterLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.QuantityEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PriceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DiscountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TotalLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.TaxLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ShippingEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GrandTotalLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.TimeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.StartDateEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.EndDateEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OwnerEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ContactEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.PriorityLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.CategoryEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ReasonLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ItemLookup = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.ItemGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.ItemCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ItemTotalLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.CommentMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.CommentLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SupplierEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SupplierLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SupplierLookup = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.SupplierGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.SupplierCodeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SupplierContactEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SupplierNoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RegionLookup = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.RegionGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.RegionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RegionCodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RegionNameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ZoneEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ZoneLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AreaLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AreaEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AreaNoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AreaNoteEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AreaNameLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.BranchEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.BranchCodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.BranchNameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.BranchContactEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.BranchLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.BranchNoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RemarksMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.RemarksLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.RemarksEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RemarksTitleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AccountLookup = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.AccountGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.AccountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.AccountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._extraTextEditFourteen = New DevExpress.XtraEditors.TextEdit()
+        Me._extraLabelSeventeen = New DevExpress.XtraEditors.LabelControl()
+        Me._extraSearchLookUpFour = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me._extraGridViewFour = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._extraTextEditFifteen = New DevExpress.XtraEditors.TextEdit()
+        Me._extraLabelEighteen = New DevExpress.XtraEditors.LabelControl()
+        Me._extraLabelNineteen = New DevExpress.XtraEditors.LabelControl()
+        Me._extraLabelTwenty = New DevExpress.XtraEditors.LabelControl()
+        Me._isActiveCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._isDefaultCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me._saveMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._cancelMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._printMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._exportMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._importMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._deleteMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._newMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._helpButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._statusBarItem = New DevExpress.XtraBars.BarStaticItem()
+        Me._fileSubItem = New DevExpress.XtraBars.BarSubItem()
+        Me._copyMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._pasteMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._undoMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._redoMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._editSubItem = New DevExpress.XtraBars.BarSubItem()
+        Me._findMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._replaceMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._sortMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._filterMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._refreshMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._viewSubItem = New DevExpress.XtraBars.BarSubItem()
+        Me._toolsSubItem = New DevExpress.XtraBars.BarSubItem()
+        Me._optionsMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._aboutMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._lockMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._unlockMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._approveMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._rejectMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._archiveMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._restoreMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._historyMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._auditMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._reportMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._chartMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._mailMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._attachMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me._detachMenuItem = New BarButtonItem()
+        Me._linkMenuItem = New BarButtonItem()
+        Me._unlinkMenuItem = New BarButtonItem()
+        Me._shareMenuItem = New BarButtonItem()
+        Me._printPreviewMenuItem = New BarButtonItem()
+        Me._logMenuItem = New BarButtonItem()
+        Me._closeButton = New SimpleButton()
+        Me._closeLabel = New LabelControl()
+        Me._closeTextEdit = New TextEdit()
+        Me._closeMenuItem = New BarButtonItem()
+        Me._closeNoteTextEdit = New TextEdit()
+        Me._browseButton = New SimpleButton()
+        Me._browseMenuItem = New BarButtonItem()
+        Me._addButton = New SimpleButton()
+        Me._editButton = New SimpleButton()
+        Me._removeButton = New SimpleButton()
+        Me._moveUpButton = New SimpleButton()
+        Me._moveDownButton = New SimpleButton()
+        Me._pickMenuItem = New BarButtonItem()
+        Me._copyButton = New SimpleButton()
+        Me._pasteButton = New SimpleButton()
+        Me._undoButton = New SimpleButton()
+        Me._activeCheck = New CheckEdit()
+        Me._requiredCheck = New CheckEdit()
+        Me._lockedCheck = New CheckEdit()
+        Me._printCheck = New CheckEdit()
+        Me._exportCheck = New CheckEdit()
+        Me._applyFilterButton = New SimpleButton()
+        Me._applyMenuItem = New BarButtonItem()
+        Me._visibleCheck = New CheckEdit()
+        Me._previousButton = New SimpleButton()
+        Me._nextButton = New SimpleButton()
+        Me._firstButton = New SimpleButton()
+        Me._pageLabel = New LabelControl()
+        Me._totalPagesLabel = New LabelControl()
+        Me._pageLookUp = New LookUpEdit()
+        Me._pageInfoLabel = New LabelControl()
+        Me._pageTextEdit = New TextEdit()
+        Me._moreSubItem = New BarSubItem()
+        Me._moreMenuItemOne = New BarButtonItem()
+        Me._moreMenuItemTwo = New BarButtonItem()
+        Me._moreStatusItem = New BarStaticItem()
+        Me._summaryTextEditOne = New TextEdit()
+        Me._summaryTextEditTwo = New TextEdit()
+        Me._summaryTextEditThree = New TextEdit()
+        Me._summaryTextEditFour = New TextEdit()
+        Me._summaryTextEditFive = New TextEdit()
+        Me._summaryLabel = New LabelControl()
+        Me._barManager = New DevExpress.XtraBars.BarManager()
+        Me._mainBar = New DevExpress.XtraBars.Bar()
+        Me._secondBar = New DevExpress.XtraBars.Bar()
+        Me._topDock = New DevExpress.XtraBars.BarDockControl()
+        Me._bottomDock = New DevExpress.XtraBars.BarDockControl()
+        Me._leftDock = New DevExpress.XtraBars.BarDockControl()
+        Me._rightDock = New DevExpress.XtraBars.BarDockControl()
+        Me._filterGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._refreshButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._categoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._categoryLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._resetButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._nameTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._startDateEdit2 = New DevExpress.XtraEditors.DateEdit()
+        Me._regionLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me._regionLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me._dateLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me._searchButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._statusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._statusLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me._nameLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._codeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._detailGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._codeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._amountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._ownerLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._ownerLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._amountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._noteTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._typeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._referenceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._referenceLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._typeLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._saveButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._unitLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._unitLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._cancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._currencyLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._currencyLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._rateTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._rateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._listGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._itemSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me._itemGridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._partSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me._partGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._quantityTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._quantityLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._totalLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me._totalTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._taxLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me._discountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._shippingLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._shippingTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._discountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._taxTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._summaryGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._linesGroup = New DevExpress.XtraEditors.GroupControl()
+        Me._lineSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me._lineGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._lineNoteTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._lineCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._valueLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.SuspendLayout()
+        Me._barManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me._mainBar, Me._secondBar})
+        Me._barManager.DockControls.Add(Me._topDock)
+        Me._barManager.DockControls.Add(Me._bottomDock)
+        Me._barManager.DockControls.Add(Me._leftDock)
+        Me._barManager.DockControls.Add(Me._rightDock)
+        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me._saveMenuItem, Me._cancelMenuItem, Me._printMenuItem, Me._exportMenuItem, Me._importMenuItem, Me._deleteMenuItem, _
+            Me._newMenuItem, Me._statusBarItem, Me._fileSubItem, Me._copyMenuItem, Me._pasteMenuItem, Me._undoMenuItem, _
+            Me._redoMenuItem, Me._editSubItem, Me._findMenuItem, Me._replaceMenuItem, Me._sortMenuItem, Me._filterMenuItem, _
+            Me._refreshMenuItem, Me._viewSubItem, Me._toolsSubItem, Me._optionsMenuItem, Me._aboutMenuItem, Me._lockMenuItem, _
+            Me._unlockMenuItem, Me._approveMenuItem, Me._rejectMenuItem, Me._archiveMenuItem, Me._restoreMenuItem, Me._historyMenuItem, _
+            Me._auditMenuItem, Me._reportMenuItem, Me._chartMenuItem, Me._mailMenuItem, Me._attachMenuItem, Me._detachMenuItem, _
+            Me._linkMenuItem, Me._unlinkMenuItem, Me._shareMenuItem, Me._printPreviewMenuItem, Me._logMenuItem, Me._closeMenuItem, _
+            Me._browseMenuItem, Me._pickMenuItem, Me._applyMenuItem, Me._moreSubItem, Me._moreMenuItemOne, Me._moreMenuItemTwo, _
+            Me._moreStatusItem})
+        Me._barManager.Form = Me
+        Me._mainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me._saveMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._cancelMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._printMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._exportMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._importMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._deleteMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._newMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._statusBarItem), New DevExpress.XtraBars.LinkPersistInfo(Me._fileSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._copyMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._pasteMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._undoMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._redoMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._editSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._findMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._replaceMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._sortMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._filterMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._refreshMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._viewSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._toolsSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._optionsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._aboutMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._lockMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._unlockMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._approveMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._rejectMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._archiveMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._restoreMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._historyMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._auditMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._reportMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._chartMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._mailMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._attachMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._detachMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._linkMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._unlinkMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._shareMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._printPreviewMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._logMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._closeMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._browseMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._pickMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._applyMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._moreSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._moreMenuItemOne), New DevExpress.XtraBars.LinkPersistInfo(Me._moreMenuItemTwo), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me._moreStatusItem)})
+        Me._topDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me._topDock.Manager = Me._barManager
+        Me._bottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me._bottomDock.Manager = Me._barManager
+        Me._leftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me._leftDock.Manager = Me._barManager
+        Me._rightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me._rightDock.Manager = Me._barManager
+        Me._lineUnitLookUp.Name = "_lineUnitLookUp"
+        Me._lineQuantityTextEdit.Name = "_lineQuantityTextEdit"
+        Me._linePriceLookUp.Name = "_linePriceLookUp"
+        Me._linePriceTextEdit.Name = "_linePriceTextEdit"
+        Me._lineTotalTextEdit.Name = "_lineTotalTextEdit"
+        Me._lineTaxTextEdit.Name = "_lineTaxTextEdit"
+        Me._lineTaxLookUp.Name = "_lineTaxLookUp"
+        Me._lineDiscountTextEdit.Name = "_lineDiscountTextEdit"
+        Me._lineDiscountLookUp.Name = "_lineDiscountLookUp"
+        Me._lineWeightTextEdit.Name = "_lineWeightTextEdit"
+        Me._lineVolumeTextEdit.Name = "_lineVolumeTextEdit"
+        Me._lineReferenceTextEdit.Name = "_lineReferenceTextEdit"
+        Me._lineStatusLookUp.Name = "_lineStatusLookUp"
+        Me._lineDueTextEdit.Name = "_lineDueTextEdit"
+        Me._lineOwnerLookUp.Name = "_lineOwnerLookUp"
+        Me._lineExtraTextEdit.Name = "_lineExtraTextEdit"
+        Me._footerGroup.Name = "_footerGroup"
+        Me._footerTextEdit.Name = "_footerTextEdit"
+        Me._footerNoteTextEdit.Name = "_footerNoteTextEdit"
+        Me._footerCodeTextEdit.Name = "_footerCodeTextEdit"
+        Me._footerAmountTextEdit.Name = "_footerAmountTextEdit"
+        Me._footerTaxTextEdit.Name = "_footerTaxTextEdit"
+        Me._footerTotalTextEdit.Name = "_footerTotalTextEdit"
+        Me._footerDiscountTextEdit.Name = "_footerDiscountTextEdit"
+        Me._footerShippingTextEdit.Name = "_footerShippingTextEdit"
+        Me._footerRateTextEdit.Name = "_footerRateTextEdit"
+        Me._footerQuantityTextEdit.Name = "_footerQuantityTextEdit"
+        Me._footerWeightTextEdit.Name = "_footerWeightTextEdit"
+        Me._footerVolumeTextEdit.Name = "_footerVolumeTextEdit"
+        Me._footerDueTextEdit.Name = "_footerDueTextEdit"
+        Me._footerExtraTextEdit.Name = "_footerExtraTextEdit"
+        Me._footerRefTextEdit.Name = "_footerRefTextEdit"
+        Me._footerCurrencyTextEdit.Name = "_footerCurrencyTextEdit"
+        Me._footerUnitTextEdit.Name = "_footerUnitTextEdit"
+        Me._footerOwnerTextEdit.Name = "_footerOwnerTextEdit"
+        Me._footerStatusTextEdit.Name = "_footerStatusTextEdit"
+        Me._footerTypeTextEdit.Name = "_footerTypeTextEdit"
+        Me._footerRegionLookUp.Name = "_footerRegionLookUp"
+        Me._footerRegionLabel.Name = "_footerRegionLabel"
+        Me._footerPeriodTextEdit.Name = "_footerPeriodTextEdit"
+        Me._headerGroup.Name = "_headerGroup"
+        Me._headerTextEdit.Name = "_headerTextEdit"
+        Me.PrimaryEdit.Name = "PrimaryEdit"
+        Me.TitleLabel.Name = "TitleLabel"
+        Me.HeaderCodeTextEdit.Name = "HeaderCodeTextEdit"
+        Me.CodeEdit.Name = "CodeEdit"
+        Me.ReferenceEdit.Name = "ReferenceEdit"
+        Me.NoteEdit.Name = "NoteEdit"
+        Me.HeaderLabel.Name = "HeaderLabel"
+        Me.SubtitleLabel.Name = "SubtitleLabel"
+        Me.FooterLabel.Name = "FooterLabel"
+        Me.AmountEdit.Name = "AmountEdit"
+        Me.QuantityEdit.Name = "QuantityEdit"
+        Me.PriceEdit.Name = "PriceEdit"
+        Me.DiscountEdit.Name = "DiscountEdit"
+        Me.TotalLabel.Name = "TotalLabel"
+        Me.TaxLabel.Name = "TaxLabel"
+        Me.ShippingEdit.Name = "ShippingEdit"
+        Me.GrandTotalLabel.Name = "GrandTotalLabel"
+        Me.DateLabel.Name = "DateLabel"
+        Me.TimeLabel.Name = "TimeLabel"
+        Me.StartDateEdit.Name = "StartDateEdit"
+        Me.EndDateEdit.Name = "EndDateEdit"
+        Me.OwnerEdit.Name = "OwnerEdit"
+        Me.ContactEdit.Name = "ContactEdit"
+        Me.StatusLabel.Name = "StatusLabel"
+        Me.PriorityLabel.Name = "PriorityLabel"
+        Me.CategoryEdit.Name = "CategoryEdit"
+        Me.ReasonLabel.Name = "ReasonLabel"
+        Me.ItemLookup.Name = "ItemLookup"
+        Me.ItemCountLabel.Name = "ItemCountLabel"
+        Me.ItemTotalLabel.Name = "ItemTotalLabel"
+        Me.CommentMemo.Name = "CommentMemo"
+        Me.CommentLabel.Name = "CommentLabel"
+        Me.SupplierEdit.Name = "SupplierEdit"
+        Me.SupplierLabel.Name = "SupplierLabel"
+        Me.SupplierLookup.Name = "SupplierLookup"
+        Me.SupplierCodeLabel.Name = "SupplierCodeLabel"
+        Me.SupplierContactEdit.Name = "SupplierContactEdit"
+        Me.SupplierNoteLabel.Name = "SupplierNoteLabel"
+        Me.RegionLookup.Name = "RegionLookup"
+        Me.RegionEdit.Name = "RegionEdit"
+        Me.RegionCodeEdit.Name = "RegionCodeEdit"
+        Me.RegionNameEdit.Name = "RegionNameEdit"
+        Me.RegionLabel.Name = "RegionLabel"
+        Me.ZoneEdit.Name = "ZoneEdit"
+        Me.ZoneLabel.Name = "ZoneLabel"
+        Me.AreaLabel.Name = "AreaLabel"
+        Me.AreaEdit.Name = "AreaEdit"
+        Me.AreaNoteLabel.Name = "AreaNoteLabel"
+        Me.AreaNoteEdit.Name = "AreaNoteEdit"
+        Me.AreaNameLabel.Name = "AreaNameLabel"
+        Me.BranchEdit.Name = "BranchEdit"
+        Me.BranchCodeEdit.Name = "BranchCodeEdit"
+        Me.BranchNameEdit.Name = "BranchNameEdit"
+        Me.BranchContactEdit.Name = "BranchContactEdit"
+        Me.BranchLabel.Name = "BranchLabel"
+        Me.BranchNoteLabel.Name = "BranchNoteLabel"
+        Me.RemarksMemo.Name = "RemarksMemo"
+        Me.RemarksLabel.Name = "RemarksLabel"
+        Me.RemarksEdit.Name = "RemarksEdit"
+        Me.RemarksTitleLabel.Name = "RemarksTitleLabel"
+        Me.AccountLookup.Name = "AccountLookup"
+        Me.AccountLabel.Name = "AccountLabel"
+        Me.AccountEdit.Name = "AccountEdit"
+        Me._extraTextEditFourteen.Name = "_extraTextEditFourteen"
+        Me._extraLabelSeventeen.Name = "_extraLabelSeventeen"
+        Me._extraSearchLookUpFour.Name = "_extraSearchLookUpFour"
+        Me._extraTextEditFifteen.Name = "_extraTextEditFifteen"
+        Me._extraLabelEighteen.Name = "_extraLabelEighteen"
+        Me._extraLabelNineteen.Name = "_extraLabelNineteen"
+        Me._extraLabelTwenty.Name = "_extraLabelTwenty"
+        Me._isActiveCheck.Name = "_isActiveCheck"
+        Me._isDefaultCheck.Name = "_isDefaultCheck"
+        Me._helpButton.Name = "_helpButton"
+        Me._closeButton.Name = "_closeButton"
+        Me._closeLabel.Name = "_closeLabel"
+        Me._closeTextEdit.Name = "_closeTextEdit"
+        Me._closeNoteTextEdit.Name = "_closeNoteTextEdit"
+        Me._browseButton.Name = "_browseButton"
+        Me._addButton.Name = "_addButton"
+        Me._editButton.Name = "_editButton"
+        Me._removeButton.Name = "_removeButton"
+        Me._moveUpButton.Name = "_moveUpButton"
+        Me._moveDownButton.Name = "_moveDownButton"
+        Me._copyButton.Name = "_copyButton"
+        Me._pasteButton.Name = "_pasteButton"
+        Me._undoButton.Name = "_undoButton"
+        Me._activeCheck.Name = "_activeCheck"
+        Me._requiredCheck.Name = "_requiredCheck"
+        Me._lockedCheck.Name = "_lockedCheck"
+        Me._printCheck.Name = "_printCheck"
+        Me._exportCheck.Name = "_exportCheck"
+        Me._applyFilterButton.Name = "_applyFilterButton"
+        Me._visibleCheck.Name = "_visibleCheck"
+        Me._previousButton.Name = "_previousButton"
+        Me._nextButton.Name = "_nextButton"
+        Me._firstButton.Name = "_firstButton"
+        Me._pageLabel.Name = "_pageLabel"
+        Me._totalPagesLabel.Name = "_totalPagesLabel"
+        Me._pageLookUp.Name = "_pageLookUp"
+        Me._pageInfoLabel.Name = "_pageInfoLabel"
+        Me._pageTextEdit.Name = "_pageTextEdit"
+        Me._summaryTextEditOne.Name = "_summaryTextEditOne"
+        Me._summaryTextEditTwo.Name = "_summaryTextEditTwo"
+        Me._summaryTextEditThree.Name = "_summaryTextEditThree"
+        Me._summaryTextEditFour.Name = "_summaryTextEditFour"
+        Me._summaryTextEditFive.Name = "_summaryTextEditFive"
+        Me._summaryLabel.Name = "_summaryLabel"
+        Me._filterGroup.Name = "_filterGroup"
+        Me._refreshButton.Name = "_refreshButton"
+        Me._categoryLookUp.Name = "_categoryLookUp"
+        Me._categoryLabel.Name = "_categoryLabel"
+        Me._resetButton.Name = "_resetButton"
+        Me._nameTextEdit.Name = "_nameTextEdit"
+        Me._startDateEdit2.Name = "_startDateEdit2"
+        Me._regionLookUp2.Name = "_regionLookUp2"
+        Me._regionLabel2.Name = "_regionLabel2"
+        Me._dateLabel2.Name = "_dateLabel2"
+        Me._searchButton.Name = "_searchButton"
+        Me._statusLookUp.Name = "_statusLookUp"
+        Me._statusLabel2.Name = "_statusLabel2"
+        Me._nameLabel.Name = "_nameLabel"
+        Me._codeTextEdit.Name = "_codeTextEdit"
+        Me._detailGroup.Name = "_detailGroup"
+        Me._codeLabel.Name = "_codeLabel"
+        Me._amountLabel.Name = "_amountLabel"
+        Me._ownerLookUp.Name = "_ownerLookUp"
+        Me._ownerLabel.Name = "_ownerLabel"
+        Me._amountTextEdit.Name = "_amountTextEdit"
+        Me._noteTextEdit.Name = "_noteTextEdit"
+        Me._typeLookUp.Name = "_typeLookUp"
+        Me._referenceTextEdit.Name = "_referenceTextEdit"
+        Me._referenceLabel.Name = "_referenceLabel"
+        Me._typeLabel.Name = "_typeLabel"
+        Me._saveButton.Name = "_saveButton"
+        Me._unitLookUp.Name = "_unitLookUp"
+        Me._unitLabel.Name = "_unitLabel"
+        Me._cancelButton.Name = "_cancelButton"
+        Me._currencyLookUp.Name = "_currencyLookUp"
+        Me._currencyLabel.Name = "_currencyLabel"
+        Me._rateTextEdit.Name = "_rateTextEdit"
+        Me._rateLabel.Name = "_rateLabel"
+        Me._listGroup.Name = "_listGroup"
+        Me._itemSearchLookUp.Name = "_itemSearchLookUp"
+        Me._partSearchLookUp.Name = "_partSearchLookUp"
+        Me._quantityTextEdit.Name = "_quantityTextEdit"
+        Me._quantityLabel.Name = "_quantityLabel"
+        Me._totalLabel2.Name = "_totalLabel2"
+        Me._totalTextEdit.Name = "_totalTextEdit"
+        Me._taxLabel2.Name = "_taxLabel2"
+        Me._discountLabel.Name = "_discountLabel"
+        Me._shippingLabel.Name = "_shippingLabel"
+        Me._shippingTextEdit.Name = "_shippingTextEdit"
+        Me._discountTextEdit.Name = "_discountTextEdit"
+        Me._taxTextEdit.Name = "_taxTextEdit"
+        Me._summaryGroup.Name = "_summaryGroup"
+        Me._linesGroup.Name = "_linesGroup"
+        Me._lineSearchLookUp.Name = "_lineSearchLookUp"
+        Me._lineNoteTextEdit.Name = "_lineNoteTextEdit"
+        Me._lineCodeTextEdit.Name = "_lineCodeTextEdit"
+        Me._valueLabel.Name = "_valueLabel"
+        Dim layout As New System.Windows.Forms.FlowLayoutPanel()
+        layout.AutoScroll = True
+        layout.Dock = System.Windows.Forms.DockStyle.Fill
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._lineUnitLookUp, Me._lineQuantityTextEdit, Me._linePriceLookUp, Me._linePriceTextEdit, Me._lineTotalTextEdit, Me._lineTaxTextEdit, _
+            Me._lineTaxLookUp, Me._lineDiscountTextEdit, Me._lineDiscountLookUp, Me._lineWeightTextEdit, Me._lineVolumeTextEdit, Me._lineReferenceTextEdit, _
+            Me._lineStatusLookUp, Me._lineDueTextEdit, Me._lineOwnerLookUp, Me._lineExtraTextEdit, Me._footerGroup, Me._footerTextEdit, _
+            Me._footerNoteTextEdit, Me._footerCodeTextEdit, Me._footerAmountTextEdit, Me._footerTaxTextEdit, Me._footerTotalTextEdit, Me._footerDiscountTextEdit, _
+            Me._footerShippingTextEdit, Me._footerRateTextEdit, Me._footerQuantityTextEdit, Me._footerWeightTextEdit, Me._footerVolumeTextEdit, Me._footerDueTextEdit, _
+            Me._footerExtraTextEdit, Me._footerRefTextEdit, Me._footerCurrencyTextEdit, Me._footerUnitTextEdit, Me._footerOwnerTextEdit, Me._footerStatusTextEdit, _
+            Me._footerTypeTextEdit, Me._footerRegionLookUp, Me._footerRegionLabel, Me._footerPeriodTextEdit, Me._headerGroup, Me._headerTextEdit, _
+            Me.PrimaryEdit, Me.TitleLabel, Me.HeaderCodeTextEdit, Me.CodeEdit, Me.ReferenceEdit, Me.NoteEdit, _
+            Me.HeaderLabel, Me.SubtitleLabel, Me.FooterLabel, Me.AmountEdit, Me.QuantityEdit, Me.PriceEdit, _
+            Me.DiscountEdit, Me.TotalLabel, Me.TaxLabel, Me.ShippingEdit, Me.GrandTotalLabel, Me.DateLabel, _
+            Me.TimeLabel, Me.StartDateEdit, Me.EndDateEdit, Me.OwnerEdit, Me.ContactEdit, Me.StatusLabel, _
+            Me.PriorityLabel, Me.CategoryEdit, Me.ReasonLabel, Me.ItemLookup, Me.ItemCountLabel, Me.ItemTotalLabel, _
+            Me.CommentMemo, Me.CommentLabel, Me.SupplierEdit, Me.SupplierLabel, Me.SupplierLookup, Me.SupplierCodeLabel, _
+            Me.SupplierContactEdit, Me.SupplierNoteLabel, Me.RegionLookup, Me.RegionEdit, Me.RegionCodeEdit, Me.RegionNameEdit, _
+            Me.RegionLabel, Me.ZoneEdit, Me.ZoneLabel, Me.AreaLabel, Me.AreaEdit, Me.AreaNoteLabel, _
+            Me.AreaNoteEdit, Me.AreaNameLabel, Me.BranchEdit, Me.BranchCodeEdit, Me.BranchNameEdit, Me.BranchContactEdit, _
+            Me.BranchLabel, Me.BranchNoteLabel, Me.RemarksMemo, Me.RemarksLabel, Me.RemarksEdit, Me.RemarksTitleLabel, _
+            Me.AccountLookup, Me.AccountLabel, Me.AccountEdit, Me._extraTextEditFourteen, Me._extraLabelSeventeen, Me._extraSearchLookUpFour, _
+            Me._extraTextEditFifteen, Me._extraLabelEighteen, Me._extraLabelNineteen, Me._extraLabelTwenty, Me._isActiveCheck, Me._isDefaultCheck, _
+            Me._helpButton, Me._closeButton, Me._closeLabel, Me._closeTextEdit, Me._closeNoteTextEdit, Me._browseButton, _
+            Me._addButton, Me._editButton, Me._removeButton, Me._moveUpButton, Me._moveDownButton, Me._copyButton, _
+            Me._pasteButton, Me._undoButton, Me._activeCheck, Me._requiredCheck, Me._lockedCheck, Me._printCheck, _
+            Me._exportCheck, Me._applyFilterButton, Me._visibleCheck, Me._previousButton, Me._nextButton, Me._firstButton, _
+            Me._pageLabel, Me._totalPagesLabel, Me._pageLookUp, Me._pageInfoLabel, Me._pageTextEdit, Me._summaryTextEditOne, _
+            Me._summaryTextEditTwo, Me._summaryTextEditThree, Me._summaryTextEditFour, Me._summaryTextEditFive, Me._summaryLabel, Me._filterGroup, _
+            Me._refreshButton, Me._categoryLookUp, Me._categoryLabel, Me._resetButton, Me._nameTextEdit, Me._startDateEdit2, _
+            Me._regionLookUp2, Me._regionLabel2, Me._dateLabel2, Me._searchButton, Me._statusLookUp, Me._statusLabel2, _
+            Me._nameLabel, Me._codeTextEdit, Me._detailGroup, Me._codeLabel, Me._amountLabel, Me._ownerLookUp, _
+            Me._ownerLabel, Me._amountTextEdit, Me._noteTextEdit, Me._typeLookUp, Me._referenceTextEdit, Me._referenceLabel, _
+            Me._typeLabel, Me._saveButton, Me._unitLookUp, Me._unitLabel, Me._cancelButton, Me._currencyLookUp, _
+            Me._currencyLabel, Me._rateTextEdit, Me._rateLabel, Me._listGroup, Me._itemSearchLookUp, Me._partSearchLookUp, _
+            Me._quantityTextEdit, Me._quantityLabel, Me._totalLabel2, Me._totalTextEdit, Me._taxLabel2, Me._discountLabel, _
+            Me._shippingLabel, Me._shippingTextEdit, Me._discountTextEdit, Me._taxTextEdit, Me._summaryGroup, Me._linesGroup, _
+            Me._lineSearchLookUp, Me._lineNoteTextEdit, Me._lineCodeTextEdit, Me._valueLabel})
+        Me.Controls.Add(layout)
+        Me.Controls.Add(Me._topDock)
+        Me.Controls.Add(Me._bottomDock)
+        Me.Controls.Add(Me._leftDock)
+        Me.Controls.Add(Me._rightDock)
+        Me.Name = "EntryEditorForm3"
+        Me.ResumeLayout(False)
+    End Sub
 End Class
