@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class AccountForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _gridFourth As DevExpress.XtraGrid.GridControl
+    Friend WithEvents LogGrid As DevExpress.XtraGrid.GridControl
 
     ''' <summary>
     ''' Errors are swallowed so that saving bounds or the name can never block the form from
@@ -193,8 +193,8 @@ Partial Public NotInheritable Class AccountForm
                 StatusLookup.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
                 DataAccess.BindLookUpFromQuery(StatusLookup, CStr(StatusLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), _connectionString, String.Empty, False, CByte(12))
 
-                TypeLookup.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
-                DataAccess.BindLookUpFromQuery(TypeLookup, CStr(TypeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), _connectionString, String.Empty, False, CByte(12))
+                RegionLookup.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
+                DataAccess.BindLookUpFromQuery(RegionLookup, CStr(RegionLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), _connectionString, String.Empty, False, CByte(12))
 
                 OwnerLookup.Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
                 DataAccess.BindLookUpFromQuery(OwnerLookup, CStr(OwnerLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), _connectionString, String.Empty, False, CByte(12))
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class AccountForm
                 ' bindings above have filled the data sources.
                 CategoryLookup.EditValue = CategoryLookup.Properties.GetDataSourceValue(CategoryLookup.Properties.ValueMember, 0)
                 StatusLookup.EditValue = StatusLookup.Properties.GetDataSourceValue(StatusLookup.Properties.ValueMember, 0)
-                TypeLookup.EditValue = TypeLookup.Properties.GetDataSourceValue(TypeLookup.Properties.ValueMember, 0)
+                RegionLookup.EditValue = RegionLookup.Properties.GetDataSourceValue(RegionLookup.Properties.ValueMember, 0)
                 OwnerLookup.EditValue = OwnerLookup.Properties.GetDataSourceValue(OwnerLookup.Properties.ValueMember, 0)
 
                 CopyFromLookup.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)

@@ -141,7 +141,7 @@ Partial Public Class AccountForm
                 ' An identity of 0 or less stops the whole run at the message below.
                 If STOKR > 0 Then
                     ' The bound is inclusive, so a spin value of 3 inserts four lines per record.
-                    For j As Object = 0 To SpinEdit1.EditValue
+                    For j As Object = 0 To QuantitySpin.EditValue
                         EvrakG = AppHelper.GetRandomInRange(0, TableLoader.ProductTable.Rows.Count)
                         SatirR = TableLoader.ProductTable.AsEnumerable().ElementAtOrDefault(CInt(EvrakG))
                         ' ALT is the key column of the same randomly chosen row as SatirR.

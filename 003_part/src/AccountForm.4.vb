@@ -117,7 +117,7 @@ Partial Public NotInheritable Class AccountForm
                     AppHelper.EscapeQuotes(passtbao) & CallerVerifier.GetString2(-1144016215) &
                     IIf(idv = 0, CallerVerifier.GetString2(-1144224437), idv.ToString()) &
                     CallerVerifier.GetString2(-1144120393) & StatusLookup.EditValue &
-                    CallerVerifier.GetString2(-1144066343) & TypeLookup.EditValue &
+                    CallerVerifier.GetString2(-1144066343) & RegionLookup.EditValue &
                     CallerVerifier.GetString2(-1144066343) & OwnerLookup.EditValue &
                     CallerVerifier.GetString2(-1142856139) & CallerVerifier.GetString2(-1143114543)
 
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class AccountForm
 
             Try
                 sqlTran.Commit()
-                SalesReports.NotifyAndShowResult(_connectionString, batchId, CInt(TypeLookup.EditValue), LoadProgress, True, False)
+                SalesReports.NotifyAndShowResult(_connectionString, batchId, CInt(RegionLookup.EditValue), LoadProgress, True, False)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142856189)), 5000)
             Catch ex As Exception
                 sqlTran.Rollback()

@@ -64,7 +64,7 @@ Partial Public NotInheritable Class AccountForm
 
             ' The button is disabled only after every check passes. The Finally re-enables it on
             ' all paths, including the early Returns above where it was never disabled.
-            SubmitButton.Enabled = False
+            CloseButton.Enabled = False
 
             ' Each part is followed by the same separator string. The opening parts and the
             ' closing part recur across the confirmations on this form.
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class AccountForm
                     ' Exceptions from the import are swallowed by the empty Catch, so they reach
                     ' neither the outer handler nor the user. The Finally hides WaitPanel on every
                     ' path.
-                    If DataImportHelper.ImportDataFiles(_filePath2, _accessCode, _period, DetailGridView, FooterProgress, True, True, NoteLabel, StatusLabel, password) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
+                    If DataImportHelper.ImportDataFiles(_filePath2, _accessCode, _period, DetailGridView, FooterProgress, True, True, NoteLabel, MainGroupLabel, password) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
                 Catch
                 Finally
                     WaitPanel.Visible = False
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class AccountForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142851843) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            SubmitButton.Enabled = True
+            CloseButton.Enabled = True
         End Try
     End Sub
 
@@ -128,11 +128,11 @@ Partial Public NotInheritable Class AccountForm
     End Sub
 
     Private Sub OnShowLogClick(sender As Object, e As EventArgs)
-        GridHelper.BindNoteColumn(LogGrid, LogGridView, False)
+        GridHelper.BindNoteColumn(LogGrid, ResultGridView, False)
     End Sub
 
     Private Sub OnShowHistoryClick(sender As Object, e As EventArgs)
-        GridHelper.ExportGridToFile(LogGridView, LogProgress, Nothing, True, String.Empty, False)
+        GridHelper.ExportGridToFile(ResultGridView, TaskProgress, Nothing, True, String.Empty, False)
     End Sub
 
     Public Sub OpenBrowserWindow()
@@ -277,7 +277,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            UploadButton.Enabled = False
+            ExportButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142852603)) & CallerVerifier.GetString2(-1144108132)
@@ -295,24 +295,24 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142850337) & ex.Message.ToString(), 10000)
         Finally
-            UploadButton.Enabled = True
+            ExportButton.Enabled = True
         End Try
     End Sub
 
     Private Function TryConnect(filePath As String, accessCode As String, period As Integer, showError As Boolean) As Boolean
         Dim affected As Integer
         Try
-            GridHelper.BindNoteColumn(LogGrid, LogGridView, False)
+            GridHelper.BindNoteColumn(LogGrid, ResultGridView, False)
             ' The period is appended as text, so period 7 gives the base statement followed by
             ' "7". affected is filled by the call and only chooses which log line is written.
             DataAccess.ExecuteNonQueryTransactionAt(CallerVerifier.GetString2(-1142850348) & CStr(period), accessCode, affected, 30)
-            If affected > 0 Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850434)), LogGridView, Nothing, String.Empty, True) Else GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850057)), LogGridView, Nothing, String.Empty, True)
-            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1144501138)), LogGridView, Nothing, String.Empty, True)
+            If affected > 0 Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850434)), ResultGridView, Nothing, String.Empty, True) Else GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142850057)), ResultGridView, Nothing, String.Empty, True)
+            GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1144501138)), ResultGridView, Nothing, String.Empty, True)
             ' True means the statement ran without an exception, even when it affected no rows.
             ' False comes only from the Catch below.
             Return True
         Catch ex As Exception
-            GridHelper.AddTimestampedLogRow(ex.Message.ToString(), LogGridView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString(), ResultGridView, Nothing, String.Empty, False)
             If showError Then XtraMessageBox.Show(CallerVerifier.GetString2(-1142850228) & ex.Message.ToString())
             Return False
         End Try
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            SyncFilesButton.Enabled = False
+            ApplyButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142850215)) & CallerVerifier.GetString2(-1144108132)
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142849856) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            SyncFilesButton.Enabled = True
+            ApplyButton.Enabled = True
         End Try
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            SyncWithOptionsButton.Enabled = False
+            ResetButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142849827)) & CallerVerifier.GetString2(-1144108132)
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142850022) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            SyncWithOptionsButton.Enabled = True
+            ResetButton.Enabled = True
         End Try
     End Sub
 
@@ -411,7 +411,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            ShowLocalFilesButton.Enabled = False
+            CancelButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142850025)) & CallerVerifier.GetString2(-1144108132)
@@ -426,7 +426,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142849648) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            ShowLocalFilesButton.Enabled = True
+            CancelButton.Enabled = True
         End Try
     End Sub
 
@@ -441,7 +441,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            DownloadButton.Enabled = False
+            RefreshButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142849683)) & CallerVerifier.GetString2(-1144108132)
@@ -456,7 +456,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142865686) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            DownloadButton.Enabled = True
+            RefreshButton.Enabled = True
         End Try
     End Sub
 

@@ -2,53 +2,53 @@ Partial Public NotInheritable Class AllocationForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents TabControl01 As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents TabPage02 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents TabPage12 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents TextBox06 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTabPage57 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetTabPage12 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetRateEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label07 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox09 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox21 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label08 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label05 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextBox04 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TabPage03 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetTextBox23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTabPage02 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents Group43 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label26 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox15 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox19 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox21 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox67 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextBox11 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SpinBox25 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Label10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SpinBox27 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents Group31 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Grid44 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView45 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetGroup43 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetGrid47 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GetGridView33 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents Group46 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Grid32 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView33 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetGridView45 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ContextMenu49 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuItem50 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem51 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Group37 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Grid47 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView48 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetGridView39 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ContextMenu34 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuItem35 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem36 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Group28 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Grid38 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView39 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetGridView48 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents Group13 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Grid29 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView30 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetGrid44 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GetGridView72 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ContextMenu52 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuItem56 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem53 As System.Windows.Forms.ToolStripMenuItem
@@ -66,11 +66,11 @@ Partial Public NotInheritable Class AllocationForm3
     Friend WithEvents TextBox63 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label64 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label65 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox66 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextBox67 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCostTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox69 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label68 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox69 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox63 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Group70 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Grid71 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _reviewGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetGrid71 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GetLinkGridView As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

@@ -101,16 +101,16 @@ Partial Public NotInheritable Class AllocationForm3
     Public Sub LoadBatchGrid()
         Try
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790677) & TargetId.ToString & CallerVerifier.GetString2(-1144253922)
-            GetGrid29.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144853677)).Visible = False
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144123753)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144246832))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144126548)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144234618))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144212035)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143394968))
-            GetGridView30.Columns(CallerVerifier.GetString2(-1144010416)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144099913))
-            GetGridView30.OptionsView.ColumnAutoWidth = True
+            Grid38.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
+            RowGrid.Columns(CallerVerifier.GetString2(-1144853677)).Visible = False
+            RowGrid.Columns(CallerVerifier.GetString2(-1144123753)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144246832))
+            RowGrid.Columns(CallerVerifier.GetString2(-1144126548)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144234618))
+            RowGrid.Columns(CallerVerifier.GetString2(-1144212035)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143394968))
+            RowGrid.Columns(CallerVerifier.GetString2(-1144010416)).Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144099913))
+            RowGrid.OptionsView.ColumnAutoWidth = True
 
-            _columnTotal = GridHelper.SumGridColumnRounded(GetGridView30, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
-            GridHelper.AddFooterSummary(GetGridView30, CallerVerifier.GetString2(-1144010416), TranslationModule.Translate(CallerVerifier.GetString2(-1142790800)), 2)
+            _columnTotal = GridHelper.SumGridColumnRounded(RowGrid, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
+            GridHelper.AddFooterSummary(RowGrid, CallerVerifier.GetString2(-1144010416), TranslationModule.Translate(CallerVerifier.GetString2(-1142790800)), 2)
         Catch ex As Exception
         End Try
     End Sub
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class AllocationForm3
             Dim dataCell As String = ExportHelper.CollectIdChain(CallerVerifier.GetString2(-1144197126), idCursDetineri)
             If dataCell.Length > 0 Then
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142722133) & _currentCode & CallerVerifier.GetString2(-1142722295) & _currentCode & CallerVerifier.GetString2(-1142722287) & dataCell & CallerVerifier.GetString2(-1143060296)
-                GetGrid32.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
+                Grid32.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
                 GetGridView33.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
                 GetGridView33.Columns(CallerVerifier.GetString2(-1144212035)).Caption = GetRateTypeLabel()
                 GetGridView33.Columns(CallerVerifier.GetString2(-1142790215)).Caption = GetRateTypeLabel() & CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232585))
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class AllocationForm3
                 GetGridView33.Columns(CallerVerifier.GetString2(-1144249026)).Width = 45
                 GetGridView33.Columns(CallerVerifier.GetString2(-1144211503)).Width = 100
             Else
-                GetGrid32.DataSource = Nothing
+                Grid32.DataSource = Nothing
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144508128) & ex.Message.ToString, 10000)
@@ -228,8 +228,8 @@ Partial Public NotInheritable Class AllocationForm3
             LoadFocusedRow()
             If idCursDetineri = 0 Then Exit Sub
 
-            GetTextBox09.Text = denCursDetineri
-            GetTextBox04.EditValue = ExportHelper.ReadDecimalForId(idCursDetineri)
+            TextBox11.Text = denCursDetineri
+            TextBox04.EditValue = ExportHelper.ReadDecimalForId(idCursDetineri)
 
             UpdateBalance()
 
@@ -238,9 +238,9 @@ Partial Public NotInheritable Class AllocationForm3
             ConfigureGrid()
 
             If File.Exists(_imagePath) Then
-                GetPicture55.Image = System.Drawing.Image.FromFile(_imagePath)
+                Picture55.Image = System.Drawing.Image.FromFile(_imagePath)
             Else
-                GetPicture55.Image = Nothing
+                Picture55.Image = Nothing
             End If
 
 
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class AllocationForm3
         Try
             Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
             If Not ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(rowPartHandler) Then
-                GetTextBox06.EditValue = GetTextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().SignFactor * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+                TextBox63.EditValue = TextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().SignFactor * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch ex As Exception
         End Try
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class AllocationForm3
 
             Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
 
-            If GetGridView30.IsGroupRow(rowPartHandler) Then
+            If RowGrid.IsGroupRow(rowPartHandler) Then
                 idCursDetineri = 0
                 denCursDetineri = String.Empty
                 _imagePath = String.Empty
@@ -304,12 +304,12 @@ Partial Public NotInheritable Class AllocationForm3
                 GetGridView48.OptionsView.ColumnAutoWidth = True
                 LoadFocusedRow()
                 If idCursDetineri = 0 Then
-                    GetGroup37.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142729373))
-                    GetGrid38.DataSource = Nothing
+                    Group43.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142729373))
+                    Grid47.DataSource = Nothing
                 Else
-                    GetGroup37.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
+                    Group43.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().AccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
-                    GetGrid38.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
+                    Grid47.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
                     GetGridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
                     GridHelper.FormatAlternateNumericColumn(GetGridView39, CallerVerifier.GetString2(-1144234618))
                     GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1144795576))

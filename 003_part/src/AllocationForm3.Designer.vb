@@ -5,59 +5,59 @@ Partial Class AllocationForm3
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.TabControl01 = New DevExpress.XtraTab.XtraTabControl()
-        Me.TabPage02 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetTabPage57 = New DevExpress.XtraTab.XtraTabPage()
         Me.Picture55 = New DevExpress.XtraEditors.PictureEdit()
         Me.Group43 = New DevExpress.XtraEditors.GroupControl()
-        Me.Grid44 = New DevExpress.XtraGrid.GridControl()
+        Me.GetGrid47 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu49 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.MenuItem50 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem51 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GridView45 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.Group31 = New DevExpress.XtraEditors.GroupControl()
+        Me.GetGridView33 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetGroup43 = New DevExpress.XtraEditors.GroupControl()
         Me.Grid32 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu34 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.MenuItem35 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem36 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem56 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GridView33 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.TextBox06 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetGridView45 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetRateEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label07 = New DevExpress.XtraEditors.LabelControl()
         Me.Label08 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox09 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox21 = New DevExpress.XtraEditors.TextEdit()
         Me.TextBox04 = New DevExpress.XtraEditors.TextEdit()
         Me.Label05 = New DevExpress.XtraEditors.LabelControl()
-        Me.TabPage12 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetTabPage12 = New DevExpress.XtraTab.XtraTabPage()
         Me.Group46 = New DevExpress.XtraEditors.GroupControl()
         Me.Grid47 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu52 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.MenuItem53 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem54 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GridView48 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetGridView39 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.Group37 = New DevExpress.XtraEditors.GroupControl()
         Me.Grid38 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu40 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.MenuItem41 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem42 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GridView39 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.TabPage03 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetGridView48 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetTabPage02 = New DevExpress.XtraTab.XtraTabPage()
         Me.Group28 = New DevExpress.XtraEditors.GroupControl()
-        Me.Grid29 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView30 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetGrid44 = New DevExpress.XtraGrid.GridControl()
+        Me.GetGridView72 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.Label24 = New DevExpress.XtraEditors.LabelControl()
         Me.SpinBox25 = New DevExpress.XtraEditors.SpinEdit()
         Me.Label26 = New DevExpress.XtraEditors.LabelControl()
         Me.SpinBox27 = New DevExpress.XtraEditors.SpinEdit()
         Me.Group13 = New DevExpress.XtraEditors.GroupControl()
         Me.Label14 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox15 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox23 = New DevExpress.XtraEditors.TextEdit()
         Me.Label16 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox17 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox15 = New DevExpress.XtraEditors.TextEdit()
         Me.Label18 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox19 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox19 = New DevExpress.XtraEditors.TextEdit()
         Me.Label20 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox21 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox17 = New DevExpress.XtraEditors.TextEdit()
         Me.Label22 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox23 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox67 = New DevExpress.XtraEditors.TextEdit()
         Me.Label10 = New DevExpress.XtraEditors.LabelControl()
         Me.TextBox11 = New DevExpress.XtraEditors.TextEdit()
         Me.TabPage57 = New DevExpress.XtraTab.XtraTabPage()
@@ -69,13 +69,13 @@ Partial Class AllocationForm3
         Me.TextBox63 = New DevExpress.XtraEditors.TextEdit()
         Me.Label64 = New DevExpress.XtraEditors.LabelControl()
         Me.Label65 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox66 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextBox67 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetCostTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox69 = New DevExpress.XtraEditors.TextEdit()
         Me.Label68 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox69 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox63 = New DevExpress.XtraEditors.TextEdit()
         Me.Button60 = New DevExpress.XtraEditors.SimpleButton()
         Me.Group70 = New DevExpress.XtraEditors.GroupControl()
-        Me.Grid71 = New DevExpress.XtraGrid.GridControl()
+        Me.GetGrid71 = New DevExpress.XtraGrid.GridControl()
         Me.RowGrid = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.DetailsTab = New DevExpress.XtraTab.XtraTabPage()
         Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
@@ -90,57 +90,57 @@ Partial Class AllocationForm3
         Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
         CType(Me.TabControl01, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl01.SuspendLayout()
-        Me.TabPage02.SuspendLayout()
+        Me.GetTabPage57.SuspendLayout()
         CType(Me.Picture55.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group43, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group43.SuspendLayout()
-        CType(Me.Grid44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGrid47, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu49.SuspendLayout()
-        CType(Me.GridView45, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Group31, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Group31.SuspendLayout()
+        CType(Me.GetGridView33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGroup43, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GetGroup43.SuspendLayout()
         CType(Me.Grid32, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu34.SuspendLayout()
-        CType(Me.GridView33, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox06.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox09.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGridView45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetRateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox21.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextBox04.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.TabPage12.SuspendLayout()
+        Me.GetTabPage12.SuspendLayout()
         CType(Me.Group46, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group46.SuspendLayout()
         CType(Me.Grid47, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu52.SuspendLayout()
-        CType(Me.GridView48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGridView39, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group37, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group37.SuspendLayout()
         CType(Me.Grid38, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu40.SuspendLayout()
-        CType(Me.GridView39, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.TabPage03.SuspendLayout()
+        CType(Me.GetGridView48, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GetTabPage02.SuspendLayout()
         CType(Me.Group28, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group28.SuspendLayout()
-        CType(Me.Grid29, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridView30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGrid44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGridView72, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpinBox25.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpinBox27.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group13, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group13.SuspendLayout()
-        CType(Me.TextBox15.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox17.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox19.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox21.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox23.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox23.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox15.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox19.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox17.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox67.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextBox11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage57.SuspendLayout()
         CType(Me.Group58, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group58.SuspendLayout()
         CType(Me.TextBox63.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox66.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox67.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextBox69.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCostTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox69.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextBox63.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group70, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group70.SuspendLayout()
-        CType(Me.Grid71, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetGrid71, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RowGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DetailsTab.SuspendLayout()
         CType(Me.ValueEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -154,25 +154,25 @@ Partial Class AllocationForm3
         Me.TabControl01.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl01.Location = New System.Drawing.Point(0, 0)
         Me.TabControl01.Name = "xtraTabControl"
-        Me.TabControl01.SelectedTabPage = Me.TabPage02
+        Me.TabControl01.SelectedTabPage = Me.GetTabPage57
         Me.TabControl01.Size = New System.Drawing.Size(525, 487)
         Me.TabControl01.TabIndex = 0
-        Me.TabControl01.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabPage12, Me.TabPage02, Me.TabPage03, Me.TabPage57, Me.DetailsTab})
+        Me.TabControl01.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GetTabPage12, Me.GetTabPage57, Me.GetTabPage02, Me.TabPage57, Me.DetailsTab})
         '
         'TabPage02
         '
-        Me.TabPage02.Controls.Add(Me.Picture55)
-        Me.TabPage02.Controls.Add(Me.Group43)
-        Me.TabPage02.Controls.Add(Me.Group31)
-        Me.TabPage02.Controls.Add(Me.TextBox06)
-        Me.TabPage02.Controls.Add(Me.Label07)
-        Me.TabPage02.Controls.Add(Me.Label08)
-        Me.TabPage02.Controls.Add(Me.TextBox09)
-        Me.TabPage02.Controls.Add(Me.TextBox04)
-        Me.TabPage02.Controls.Add(Me.Label05)
-        Me.TabPage02.Name = "xtraTabPage2"
-        Me.TabPage02.Size = New System.Drawing.Size(519, 459)
-        Me.TabPage02.Text = "Detail DATA"
+        Me.GetTabPage57.Controls.Add(Me.Picture55)
+        Me.GetTabPage57.Controls.Add(Me.Group43)
+        Me.GetTabPage57.Controls.Add(Me.GetGroup43)
+        Me.GetTabPage57.Controls.Add(Me.GetRateEdit)
+        Me.GetTabPage57.Controls.Add(Me.Label07)
+        Me.GetTabPage57.Controls.Add(Me.Label08)
+        Me.GetTabPage57.Controls.Add(Me.GetTextBox21)
+        Me.GetTabPage57.Controls.Add(Me.TextBox04)
+        Me.GetTabPage57.Controls.Add(Me.Label05)
+        Me.GetTabPage57.Name = "xtraTabPage2"
+        Me.GetTabPage57.Size = New System.Drawing.Size(519, 459)
+        Me.GetTabPage57.Text = "Detail DATA"
         '
         'Picture55
         '
@@ -187,7 +187,7 @@ Partial Class AllocationForm3
         Me.Group43.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Group43.Controls.Add(Me.Grid44)
+        Me.Group43.Controls.Add(Me.GetGrid47)
         Me.Group43.Location = New System.Drawing.Point(5, 307)
         Me.Group43.Name = "GroupControl9"
         Me.Group43.Size = New System.Drawing.Size(513, 157)
@@ -196,15 +196,15 @@ Partial Class AllocationForm3
         '
         'Grid44
         '
-        Me.Grid44.ContextMenuStrip = Me.ContextMenu49
-        Me.Grid44.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Grid44.EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.Grid44.Location = New System.Drawing.Point(2, 21)
-        Me.Grid44.MainView = Me.GridView45
-        Me.Grid44.Name = "gridcontrol4"
-        Me.Grid44.Size = New System.Drawing.Size(509, 134)
-        Me.Grid44.TabIndex = 14
-        Me.Grid44.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView45})
+        Me.GetGrid47.ContextMenuStrip = Me.ContextMenu49
+        Me.GetGrid47.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GetGrid47.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.GetGrid47.Location = New System.Drawing.Point(2, 21)
+        Me.GetGrid47.MainView = Me.GetGridView33
+        Me.GetGrid47.Name = "gridcontrol4"
+        Me.GetGrid47.Size = New System.Drawing.Size(509, 134)
+        Me.GetGrid47.TabIndex = 14
+        Me.GetGrid47.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView33})
         '
         'ContextMenu49
         '
@@ -228,38 +228,38 @@ Partial Class AllocationForm3
         '
         'GridView45
         '
-        Me.GridView45.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView45.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GridView45.Appearance.GroupRow.Options.UseFont = True
-        Me.GridView45.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GridView45.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView45.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GridView45.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridView45.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GridView45.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridView45.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView45.Appearance.Row.Options.UseFont = True
-        Me.GridView45.ColumnPanelRowHeight = 40
-        Me.GridView45.GridControl = Me.Grid44
-        Me.GridView45.Name = "gridview4"
-        Me.GridView45.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView45.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView45.OptionsBehavior.Editable = False
-        Me.GridView45.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GridView45.OptionsSelection.MultiSelect = True
-        Me.GridView45.OptionsView.RowAutoHeight = True
-        Me.GridView45.OptionsView.ShowGroupPanel = False
+        Me.GetGridView33.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView33.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetGridView33.Appearance.GroupRow.Options.UseFont = True
+        Me.GetGridView33.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetGridView33.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView33.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetGridView33.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetGridView33.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetGridView33.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GetGridView33.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView33.Appearance.Row.Options.UseFont = True
+        Me.GetGridView33.ColumnPanelRowHeight = 40
+        Me.GetGridView33.GridControl = Me.GetGrid47
+        Me.GetGridView33.Name = "gridview4"
+        Me.GetGridView33.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView33.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView33.OptionsBehavior.Editable = False
+        Me.GetGridView33.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetGridView33.OptionsSelection.MultiSelect = True
+        Me.GetGridView33.OptionsView.RowAutoHeight = True
+        Me.GetGridView33.OptionsView.ShowGroupPanel = False
         '
         'Group31
         '
-        Me.Group31.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GetGroup43.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Group31.Controls.Add(Me.Grid32)
-        Me.Group31.Location = New System.Drawing.Point(3, 152)
-        Me.Group31.Name = "xtraTabPage1"
-        Me.Group31.Size = New System.Drawing.Size(513, 149)
-        Me.Group31.TabIndex = 283
-        Me.Group31.Text = "Detail Garansi"
+        Me.GetGroup43.Controls.Add(Me.Grid32)
+        Me.GetGroup43.Location = New System.Drawing.Point(3, 152)
+        Me.GetGroup43.Name = "xtraTabPage1"
+        Me.GetGroup43.Size = New System.Drawing.Size(513, 149)
+        Me.GetGroup43.TabIndex = 283
+        Me.GetGroup43.Text = "Detail Garansi"
         '
         'Grid32
         '
@@ -267,11 +267,11 @@ Partial Class AllocationForm3
         Me.Grid32.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid32.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.Grid32.Location = New System.Drawing.Point(2, 21)
-        Me.Grid32.MainView = Me.GridView33
+        Me.Grid32.MainView = Me.GetGridView45
         Me.Grid32.Name = "GroupControl3"
         Me.Grid32.Size = New System.Drawing.Size(509, 126)
         Me.Grid32.TabIndex = 14
-        Me.Grid32.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView33})
+        Me.Grid32.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView45})
         '
         'ContextMenu34
         '
@@ -302,45 +302,45 @@ Partial Class AllocationForm3
         '
         'GridView33
         '
-        Me.GridView33.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView33.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GridView33.Appearance.GroupRow.Options.UseFont = True
-        Me.GridView33.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GridView33.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView33.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GridView33.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridView33.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GridView33.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridView33.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView33.Appearance.Row.Options.UseFont = True
-        Me.GridView33.ColumnPanelRowHeight = 40
-        Me.GridView33.GridControl = Me.Grid32
-        Me.GridView33.Name = "GridView3"
-        Me.GridView33.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView33.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView33.OptionsBehavior.Editable = False
-        Me.GridView33.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GridView33.OptionsSelection.MultiSelect = True
-        Me.GridView33.OptionsView.RowAutoHeight = True
-        Me.GridView33.OptionsView.ShowGroupPanel = False
+        Me.GetGridView45.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView45.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetGridView45.Appearance.GroupRow.Options.UseFont = True
+        Me.GetGridView45.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetGridView45.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView45.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetGridView45.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetGridView45.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetGridView45.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GetGridView45.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView45.Appearance.Row.Options.UseFont = True
+        Me.GetGridView45.ColumnPanelRowHeight = 40
+        Me.GetGridView45.GridControl = Me.Grid32
+        Me.GetGridView45.Name = "GridView3"
+        Me.GetGridView45.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView45.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView45.OptionsBehavior.Editable = False
+        Me.GetGridView45.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetGridView45.OptionsSelection.MultiSelect = True
+        Me.GetGridView45.OptionsView.RowAutoHeight = True
+        Me.GetGridView45.OptionsView.ShowGroupPanel = False
         '
         'TextBox06
         '
-        Me.TextBox06.Location = New System.Drawing.Point(84, 55)
-        Me.TextBox06.Name = "Durasi"
-        Me.TextBox06.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox06.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
-        Me.TextBox06.Properties.Appearance.Options.UseFont = True
-        Me.TextBox06.Properties.Appearance.Options.UseForeColor = True
-        Me.TextBox06.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox06.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox06.Properties.Mask.EditMask = "G"
-        Me.TextBox06.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox06.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox06.Properties.NullText = "00:00:00"
-        Me.TextBox06.Properties.ReadOnly = True
-        Me.TextBox06.Size = New System.Drawing.Size(75, 26)
-        Me.TextBox06.TabIndex = 260
+        Me.GetRateEdit.Location = New System.Drawing.Point(84, 55)
+        Me.GetRateEdit.Name = "Durasi"
+        Me.GetRateEdit.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetRateEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.GetRateEdit.Properties.Appearance.Options.UseFont = True
+        Me.GetRateEdit.Properties.Appearance.Options.UseForeColor = True
+        Me.GetRateEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetRateEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetRateEdit.Properties.Mask.EditMask = "G"
+        Me.GetRateEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetRateEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetRateEdit.Properties.NullText = "00:00:00"
+        Me.GetRateEdit.Properties.ReadOnly = True
+        Me.GetRateEdit.Size = New System.Drawing.Size(75, 26)
+        Me.GetRateEdit.TabIndex = 260
         '
         'Label07
         '
@@ -362,15 +362,15 @@ Partial Class AllocationForm3
         '
         'TextBox09
         '
-        Me.TextBox09.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GetTextBox21.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.TextBox09.Location = New System.Drawing.Point(61, 5)
-        Me.TextBox09.Name = "If_Bot"
-        Me.TextBox09.Properties.Appearance.ForeColor = System.Drawing.Color.Red
-        Me.TextBox09.Properties.Appearance.Options.UseForeColor = True
-        Me.TextBox09.Properties.ReadOnly = True
-        Me.TextBox09.Size = New System.Drawing.Size(455, 20)
-        Me.TextBox09.TabIndex = 258
+        Me.GetTextBox21.Location = New System.Drawing.Point(61, 5)
+        Me.GetTextBox21.Name = "If_Bot"
+        Me.GetTextBox21.Properties.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.GetTextBox21.Properties.Appearance.Options.UseForeColor = True
+        Me.GetTextBox21.Properties.ReadOnly = True
+        Me.GetTextBox21.Size = New System.Drawing.Size(455, 20)
+        Me.GetTextBox21.TabIndex = 258
         '
         'TextBox04
         '
@@ -399,11 +399,11 @@ Partial Class AllocationForm3
         '
         'TabPage12
         '
-        Me.TabPage12.Controls.Add(Me.Group46)
-        Me.TabPage12.Controls.Add(Me.Group37)
-        Me.TabPage12.Name = "XtraTabPage3"
-        Me.TabPage12.Size = New System.Drawing.Size(519, 459)
-        Me.TabPage12.Text = "RECEIVE SPAREPART"
+        Me.GetTabPage12.Controls.Add(Me.Group46)
+        Me.GetTabPage12.Controls.Add(Me.Group37)
+        Me.GetTabPage12.Name = "XtraTabPage3"
+        Me.GetTabPage12.Size = New System.Drawing.Size(519, 459)
+        Me.GetTabPage12.Text = "RECEIVE SPAREPART"
         '
         'Group46
         '
@@ -423,11 +423,11 @@ Partial Class AllocationForm3
         Me.Grid47.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid47.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.Grid47.Location = New System.Drawing.Point(2, 21)
-        Me.Grid47.MainView = Me.GridView48
+        Me.Grid47.MainView = Me.GetGridView39
         Me.Grid47.Name = CallerVerifier.GetString2(-1142723016)
         Me.Grid47.Size = New System.Drawing.Size(507, 204)
         Me.Grid47.TabIndex = 14
-        Me.Grid47.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView48})
+        Me.Grid47.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView39})
         '
         'ContextMenu52
         '
@@ -451,27 +451,27 @@ Partial Class AllocationForm3
         '
         'GridView48
         '
-        Me.GridView48.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView48.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GridView48.Appearance.GroupRow.Options.UseFont = True
-        Me.GridView48.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GridView48.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView48.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GridView48.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridView48.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GridView48.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridView48.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView48.Appearance.Row.Options.UseFont = True
-        Me.GridView48.ColumnPanelRowHeight = 40
-        Me.GridView48.GridControl = Me.Grid47
-        Me.GridView48.Name = CallerVerifier.GetString2(-1142723064)
-        Me.GridView48.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView48.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView48.OptionsBehavior.Editable = False
-        Me.GridView48.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GridView48.OptionsSelection.MultiSelect = True
-        Me.GridView48.OptionsView.RowAutoHeight = True
-        Me.GridView48.OptionsView.ShowGroupPanel = False
+        Me.GetGridView39.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView39.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetGridView39.Appearance.GroupRow.Options.UseFont = True
+        Me.GetGridView39.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetGridView39.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView39.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetGridView39.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetGridView39.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetGridView39.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GetGridView39.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView39.Appearance.Row.Options.UseFont = True
+        Me.GetGridView39.ColumnPanelRowHeight = 40
+        Me.GetGridView39.GridControl = Me.Grid47
+        Me.GetGridView39.Name = CallerVerifier.GetString2(-1142723064)
+        Me.GetGridView39.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView39.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView39.OptionsBehavior.Editable = False
+        Me.GetGridView39.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetGridView39.OptionsSelection.MultiSelect = True
+        Me.GetGridView39.OptionsView.RowAutoHeight = True
+        Me.GetGridView39.OptionsView.ShowGroupPanel = False
         '
         'Group37
         '
@@ -490,11 +490,11 @@ Partial Class AllocationForm3
         Me.Grid38.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid38.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.Grid38.Location = New System.Drawing.Point(2, 21)
-        Me.Grid38.MainView = Me.GridView39
+        Me.Grid38.MainView = Me.GetGridView48
         Me.Grid38.Name = "GridControl2"
         Me.Grid38.Size = New System.Drawing.Size(509, 180)
         Me.Grid38.TabIndex = 14
-        Me.Grid38.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView39})
+        Me.Grid38.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView48})
         '
         'ContextMenu40
         '
@@ -518,48 +518,48 @@ Partial Class AllocationForm3
         '
         'GridView39
         '
-        Me.GridView39.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView39.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GridView39.Appearance.GroupRow.Options.UseFont = True
-        Me.GridView39.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GridView39.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView39.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GridView39.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridView39.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GridView39.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridView39.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView39.Appearance.Row.Options.UseFont = True
-        Me.GridView39.ColumnPanelRowHeight = 40
-        Me.GridView39.GridControl = Me.Grid38
-        Me.GridView39.Name = "GridView4"
-        Me.GridView39.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView39.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView39.OptionsBehavior.Editable = False
-        Me.GridView39.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GridView39.OptionsSelection.MultiSelect = True
-        Me.GridView39.OptionsView.RowAutoHeight = True
-        Me.GridView39.OptionsView.ShowGroupPanel = False
+        Me.GetGridView48.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView48.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetGridView48.Appearance.GroupRow.Options.UseFont = True
+        Me.GetGridView48.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetGridView48.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView48.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetGridView48.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetGridView48.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetGridView48.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GetGridView48.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView48.Appearance.Row.Options.UseFont = True
+        Me.GetGridView48.ColumnPanelRowHeight = 40
+        Me.GetGridView48.GridControl = Me.Grid38
+        Me.GetGridView48.Name = "GridView4"
+        Me.GetGridView48.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView48.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView48.OptionsBehavior.Editable = False
+        Me.GetGridView48.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetGridView48.OptionsSelection.MultiSelect = True
+        Me.GetGridView48.OptionsView.RowAutoHeight = True
+        Me.GetGridView48.OptionsView.ShowGroupPanel = False
         '
         'TabPage03
         '
-        Me.TabPage03.Controls.Add(Me.Group28)
-        Me.TabPage03.Controls.Add(Me.Label24)
-        Me.TabPage03.Controls.Add(Me.SpinBox25)
-        Me.TabPage03.Controls.Add(Me.Label26)
-        Me.TabPage03.Controls.Add(Me.SpinBox27)
-        Me.TabPage03.Controls.Add(Me.Group13)
-        Me.TabPage03.Controls.Add(Me.Label10)
-        Me.TabPage03.Controls.Add(Me.TextBox11)
-        Me.TabPage03.Name = "xtraTabPage4"
-        Me.TabPage03.Size = New System.Drawing.Size(519, 459)
-        Me.TabPage03.Text = "DB RETURN BO"
+        Me.GetTabPage02.Controls.Add(Me.Group28)
+        Me.GetTabPage02.Controls.Add(Me.Label24)
+        Me.GetTabPage02.Controls.Add(Me.SpinBox25)
+        Me.GetTabPage02.Controls.Add(Me.Label26)
+        Me.GetTabPage02.Controls.Add(Me.SpinBox27)
+        Me.GetTabPage02.Controls.Add(Me.Group13)
+        Me.GetTabPage02.Controls.Add(Me.Label10)
+        Me.GetTabPage02.Controls.Add(Me.TextBox11)
+        Me.GetTabPage02.Name = "xtraTabPage4"
+        Me.GetTabPage02.Size = New System.Drawing.Size(519, 459)
+        Me.GetTabPage02.Text = "DB RETURN BO"
         '
         'Group28
         '
         Me.Group28.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Group28.Controls.Add(Me.Grid29)
+        Me.Group28.Controls.Add(Me.GetGrid44)
         Me.Group28.Location = New System.Drawing.Point(3, 186)
         Me.Group28.Name = "GroupControl11"
         Me.Group28.Size = New System.Drawing.Size(513, 270)
@@ -568,38 +568,38 @@ Partial Class AllocationForm3
         '
         'Grid29
         '
-        Me.Grid29.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Grid29.EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.Grid29.Location = New System.Drawing.Point(2, 21)
-        Me.Grid29.MainView = Me.GridView30
-        Me.Grid29.Name = "GridControl7"
-        Me.Grid29.Size = New System.Drawing.Size(509, 247)
-        Me.Grid29.TabIndex = 14
-        Me.Grid29.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView30})
+        Me.GetGrid44.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GetGrid44.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.GetGrid44.Location = New System.Drawing.Point(2, 21)
+        Me.GetGrid44.MainView = Me.GetGridView72
+        Me.GetGrid44.Name = "GridControl7"
+        Me.GetGrid44.Size = New System.Drawing.Size(509, 247)
+        Me.GetGrid44.TabIndex = 14
+        Me.GetGrid44.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView72})
         '
         'GridView30
         '
-        Me.GridView30.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView30.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GridView30.Appearance.GroupRow.Options.UseFont = True
-        Me.GridView30.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GridView30.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView30.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GridView30.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridView30.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GridView30.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridView30.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridView30.Appearance.Row.Options.UseFont = True
-        Me.GridView30.ColumnPanelRowHeight = 40
-        Me.GridView30.GridControl = Me.Grid29
-        Me.GridView30.Name = "GridView8"
-        Me.GridView30.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView30.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridView30.OptionsBehavior.Editable = False
-        Me.GridView30.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GridView30.OptionsSelection.MultiSelect = True
-        Me.GridView30.OptionsView.RowAutoHeight = True
-        Me.GridView30.OptionsView.ShowGroupPanel = False
+        Me.GetGridView72.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView72.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetGridView72.Appearance.GroupRow.Options.UseFont = True
+        Me.GetGridView72.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetGridView72.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView72.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetGridView72.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetGridView72.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetGridView72.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GetGridView72.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetGridView72.Appearance.Row.Options.UseFont = True
+        Me.GetGridView72.ColumnPanelRowHeight = 40
+        Me.GetGridView72.GridControl = Me.GetGrid44
+        Me.GetGridView72.Name = "GridView8"
+        Me.GetGridView72.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView72.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetGridView72.OptionsBehavior.Editable = False
+        Me.GetGridView72.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetGridView72.OptionsSelection.MultiSelect = True
+        Me.GetGridView72.OptionsView.RowAutoHeight = True
+        Me.GetGridView72.OptionsView.ShowGroupPanel = False
         '
         'Label24
         '
@@ -657,15 +657,15 @@ Partial Class AllocationForm3
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Group13.CaptionImage = ImageResources.GetBitmap0062()
         Me.Group13.Controls.Add(Me.Label14)
-        Me.Group13.Controls.Add(Me.TextBox15)
+        Me.Group13.Controls.Add(Me.GetTextBox23)
         Me.Group13.Controls.Add(Me.Label16)
-        Me.Group13.Controls.Add(Me.TextBox17)
+        Me.Group13.Controls.Add(Me.GetTextBox15)
         Me.Group13.Controls.Add(Me.Label18)
-        Me.Group13.Controls.Add(Me.TextBox19)
+        Me.Group13.Controls.Add(Me.GetTextBox19)
         Me.Group13.Controls.Add(Me.Label20)
-        Me.Group13.Controls.Add(Me.TextBox21)
+        Me.Group13.Controls.Add(Me.GetTextBox17)
         Me.Group13.Controls.Add(Me.Label22)
-        Me.Group13.Controls.Add(Me.TextBox23)
+        Me.Group13.Controls.Add(Me.GetTextBox67)
         Me.Group13.Location = New System.Drawing.Point(3, 101)
         Me.Group13.Name = CallerVerifier.GetString2(-1144004115)
         Me.Group13.Size = New System.Drawing.Size(511, 79)
@@ -686,23 +686,23 @@ Partial Class AllocationForm3
         '
         'TextBox15
         '
-        Me.TextBox15.EditValue = "09-09-1999"
-        Me.TextBox15.Location = New System.Drawing.Point(151, 51)
-        Me.TextBox15.Name = "CmbAvailableReason"
-        Me.TextBox15.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox15.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox15.Properties.Appearance.Options.UseFont = True
-        Me.TextBox15.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox15.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox15.Properties.Mask.BeepOnError = True
-        Me.TextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.TextBox15.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox15.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox15.Properties.NullText = "00:00:00"
-        Me.TextBox15.Properties.ReadOnly = True
-        Me.TextBox15.Properties.ValidateOnEnterKey = True
-        Me.TextBox15.Size = New System.Drawing.Size(73, 20)
-        Me.TextBox15.TabIndex = 96
+        Me.GetTextBox23.EditValue = "09-09-1999"
+        Me.GetTextBox23.Location = New System.Drawing.Point(151, 51)
+        Me.GetTextBox23.Name = "CmbAvailableReason"
+        Me.GetTextBox23.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextBox23.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox23.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox23.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox23.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox23.Properties.Mask.BeepOnError = True
+        Me.GetTextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.GetTextBox23.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox23.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox23.Properties.NullText = "00:00:00"
+        Me.GetTextBox23.Properties.ReadOnly = True
+        Me.GetTextBox23.Properties.ValidateOnEnterKey = True
+        Me.GetTextBox23.Size = New System.Drawing.Size(73, 20)
+        Me.GetTextBox23.TabIndex = 96
         '
         'Label16
         '
@@ -718,23 +718,23 @@ Partial Class AllocationForm3
         '
         'TextBox17
         '
-        Me.TextBox17.EditValue = CallerVerifier.GetString2(-1144492559)
-        Me.TextBox17.Location = New System.Drawing.Point(297, 51)
-        Me.TextBox17.Name = "ComboBox1"
-        Me.TextBox17.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox17.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox17.Properties.Appearance.Options.UseFont = True
-        Me.TextBox17.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox17.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox17.Properties.Mask.BeepOnError = True
-        Me.TextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.TextBox17.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox17.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox17.Properties.NullText = "00:00:00"
-        Me.TextBox17.Properties.ReadOnly = True
-        Me.TextBox17.Properties.ValidateOnEnterKey = True
-        Me.TextBox17.Size = New System.Drawing.Size(73, 20)
-        Me.TextBox17.TabIndex = 94
+        Me.GetTextBox15.EditValue = CallerVerifier.GetString2(-1144492559)
+        Me.GetTextBox15.Location = New System.Drawing.Point(297, 51)
+        Me.GetTextBox15.Name = "ComboBox1"
+        Me.GetTextBox15.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextBox15.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox15.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox15.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox15.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox15.Properties.Mask.BeepOnError = True
+        Me.GetTextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.GetTextBox15.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox15.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox15.Properties.NullText = "00:00:00"
+        Me.GetTextBox15.Properties.ReadOnly = True
+        Me.GetTextBox15.Properties.ValidateOnEnterKey = True
+        Me.GetTextBox15.Size = New System.Drawing.Size(73, 20)
+        Me.GetTextBox15.TabIndex = 94
         '
         'Label18
         '
@@ -750,23 +750,23 @@ Partial Class AllocationForm3
         '
         'TextBox19
         '
-        Me.TextBox19.EditValue = "09-09-1999"
-        Me.TextBox19.Location = New System.Drawing.Point(224, 51)
-        Me.TextBox19.Name = "txtSn"
-        Me.TextBox19.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox19.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox19.Properties.Appearance.Options.UseFont = True
-        Me.TextBox19.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox19.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox19.Properties.Mask.BeepOnError = True
-        Me.TextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.TextBox19.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox19.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox19.Properties.NullText = "00:00:00"
-        Me.TextBox19.Properties.ReadOnly = True
-        Me.TextBox19.Properties.ValidateOnEnterKey = True
-        Me.TextBox19.Size = New System.Drawing.Size(73, 20)
-        Me.TextBox19.TabIndex = 92
+        Me.GetTextBox19.EditValue = "09-09-1999"
+        Me.GetTextBox19.Location = New System.Drawing.Point(224, 51)
+        Me.GetTextBox19.Name = "txtSn"
+        Me.GetTextBox19.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextBox19.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox19.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox19.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox19.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox19.Properties.Mask.BeepOnError = True
+        Me.GetTextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.GetTextBox19.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox19.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox19.Properties.NullText = "00:00:00"
+        Me.GetTextBox19.Properties.ReadOnly = True
+        Me.GetTextBox19.Properties.ValidateOnEnterKey = True
+        Me.GetTextBox19.Size = New System.Drawing.Size(73, 20)
+        Me.GetTextBox19.TabIndex = 92
         '
         'Label20
         '
@@ -782,23 +782,23 @@ Partial Class AllocationForm3
         '
         'TextBox21
         '
-        Me.TextBox21.EditValue = "09-09-1999"
-        Me.TextBox21.Location = New System.Drawing.Point(5, 51)
-        Me.TextBox21.Name = "ComboBox2"
-        Me.TextBox21.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox21.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox21.Properties.Appearance.Options.UseFont = True
-        Me.TextBox21.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox21.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox21.Properties.Mask.BeepOnError = True
-        Me.TextBox21.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.TextBox21.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox21.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox21.Properties.NullText = "00:00:00"
-        Me.TextBox21.Properties.ReadOnly = True
-        Me.TextBox21.Properties.ValidateOnEnterKey = True
-        Me.TextBox21.Size = New System.Drawing.Size(73, 20)
-        Me.TextBox21.TabIndex = 90
+        Me.GetTextBox17.EditValue = "09-09-1999"
+        Me.GetTextBox17.Location = New System.Drawing.Point(5, 51)
+        Me.GetTextBox17.Name = "ComboBox2"
+        Me.GetTextBox17.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextBox17.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox17.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox17.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox17.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox17.Properties.Mask.BeepOnError = True
+        Me.GetTextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.GetTextBox17.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox17.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox17.Properties.NullText = "00:00:00"
+        Me.GetTextBox17.Properties.ReadOnly = True
+        Me.GetTextBox17.Properties.ValidateOnEnterKey = True
+        Me.GetTextBox17.Size = New System.Drawing.Size(73, 20)
+        Me.GetTextBox17.TabIndex = 90
         '
         'Label22
         '
@@ -814,23 +814,23 @@ Partial Class AllocationForm3
         '
         'TextBox23
         '
-        Me.TextBox23.EditValue = "09-09-1999"
-        Me.TextBox23.Location = New System.Drawing.Point(78, 51)
-        Me.TextBox23.Name = "txtst"
-        Me.TextBox23.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox23.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox23.Properties.Appearance.Options.UseFont = True
-        Me.TextBox23.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox23.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox23.Properties.Mask.BeepOnError = True
-        Me.TextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.TextBox23.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox23.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox23.Properties.NullText = "00:00:00"
-        Me.TextBox23.Properties.ReadOnly = True
-        Me.TextBox23.Properties.ValidateOnEnterKey = True
-        Me.TextBox23.Size = New System.Drawing.Size(73, 20)
-        Me.TextBox23.TabIndex = 88
+        Me.GetTextBox67.EditValue = "09-09-1999"
+        Me.GetTextBox67.Location = New System.Drawing.Point(78, 51)
+        Me.GetTextBox67.Name = "txtst"
+        Me.GetTextBox67.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextBox67.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox67.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox67.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox67.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox67.Properties.Mask.BeepOnError = True
+        Me.GetTextBox67.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.GetTextBox67.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox67.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox67.Properties.NullText = "00:00:00"
+        Me.GetTextBox67.Properties.ReadOnly = True
+        Me.GetTextBox67.Properties.ValidateOnEnterKey = True
+        Me.GetTextBox67.Size = New System.Drawing.Size(73, 20)
+        Me.GetTextBox67.TabIndex = 88
         '
         'Label10
         '
@@ -882,10 +882,10 @@ Partial Class AllocationForm3
         Me.Group58.Controls.Add(Me.TextBox63)
         Me.Group58.Controls.Add(Me.Label64)
         Me.Group58.Controls.Add(Me.Label65)
-        Me.Group58.Controls.Add(Me.TextBox66)
-        Me.Group58.Controls.Add(Me.TextBox67)
+        Me.Group58.Controls.Add(Me.GetCostTextBox)
+        Me.Group58.Controls.Add(Me.GetTextBox69)
         Me.Group58.Controls.Add(Me.Label68)
-        Me.Group58.Controls.Add(Me.TextBox69)
+        Me.Group58.Controls.Add(Me.GetTextBox63)
         Me.Group58.Location = New System.Drawing.Point(5, 374)
         Me.Group58.Name = "GroupControl4"
         Me.Group58.Size = New System.Drawing.Size(344, 82)
@@ -960,45 +960,45 @@ Partial Class AllocationForm3
         '
         'TextBox66
         '
-        Me.TextBox66.EditValue = "09-09-1999"
-        Me.TextBox66.Location = New System.Drawing.Point(85, 40)
-        Me.TextBox66.Name = "NUD_LG"
-        Me.TextBox66.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox66.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox66.Properties.Appearance.Options.UseFont = True
-        Me.TextBox66.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox66.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox66.Properties.Mask.BeepOnError = True
-        Me.TextBox66.Properties.Mask.EditMask = CallerVerifier.GetString2(-1142987509)
-        Me.TextBox66.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox66.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox66.Properties.NullText = "00:00:00"
-        Me.TextBox66.Properties.ReadOnly = True
-        Me.TextBox66.Properties.ValidateOnEnterKey = True
-        Me.TextBox66.Size = New System.Drawing.Size(65, 20)
-        Me.TextBox66.TabIndex = 333
-        Me.TextBox66.TabStop = False
+        Me.GetCostTextBox.EditValue = "09-09-1999"
+        Me.GetCostTextBox.Location = New System.Drawing.Point(85, 40)
+        Me.GetCostTextBox.Name = "NUD_LG"
+        Me.GetCostTextBox.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetCostTextBox.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetCostTextBox.Properties.Appearance.Options.UseFont = True
+        Me.GetCostTextBox.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetCostTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetCostTextBox.Properties.Mask.BeepOnError = True
+        Me.GetCostTextBox.Properties.Mask.EditMask = CallerVerifier.GetString2(-1142987509)
+        Me.GetCostTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetCostTextBox.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetCostTextBox.Properties.NullText = "00:00:00"
+        Me.GetCostTextBox.Properties.ReadOnly = True
+        Me.GetCostTextBox.Properties.ValidateOnEnterKey = True
+        Me.GetCostTextBox.Size = New System.Drawing.Size(65, 20)
+        Me.GetCostTextBox.TabIndex = 333
+        Me.GetCostTextBox.TabStop = False
         '
         'TextBox67
         '
-        Me.TextBox67.EditValue = "09-09-1999"
-        Me.TextBox67.Location = New System.Drawing.Point(156, 40)
-        Me.TextBox67.Name = "NUD_SDG"
-        Me.TextBox67.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextBox67.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox67.Properties.Appearance.Options.UseFont = True
-        Me.TextBox67.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox67.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox67.Properties.Mask.BeepOnError = True
-        Me.TextBox67.Properties.Mask.EditMask = CallerVerifier.GetString2(-1142987509)
-        Me.TextBox67.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox67.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox67.Properties.NullText = "00:00:00"
-        Me.TextBox67.Properties.ReadOnly = True
-        Me.TextBox67.Properties.ValidateOnEnterKey = True
-        Me.TextBox67.Size = New System.Drawing.Size(65, 20)
-        Me.TextBox67.TabIndex = 334
-        Me.TextBox67.TabStop = False
+        Me.GetTextBox69.EditValue = "09-09-1999"
+        Me.GetTextBox69.Location = New System.Drawing.Point(156, 40)
+        Me.GetTextBox69.Name = "NUD_SDG"
+        Me.GetTextBox69.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextBox69.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox69.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox69.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox69.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox69.Properties.Mask.BeepOnError = True
+        Me.GetTextBox69.Properties.Mask.EditMask = CallerVerifier.GetString2(-1142987509)
+        Me.GetTextBox69.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox69.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox69.Properties.NullText = "00:00:00"
+        Me.GetTextBox69.Properties.ReadOnly = True
+        Me.GetTextBox69.Properties.ValidateOnEnterKey = True
+        Me.GetTextBox69.Size = New System.Drawing.Size(65, 20)
+        Me.GetTextBox69.TabIndex = 334
+        Me.GetTextBox69.TabStop = False
         '
         'Label68
         '
@@ -1011,21 +1011,21 @@ Partial Class AllocationForm3
         '
         'TextBox69
         '
-        Me.TextBox69.Location = New System.Drawing.Point(237, 40)
-        Me.TextBox69.Name = "NUD_Skb"
-        Me.TextBox69.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextBox69.Properties.Appearance.ForeColor = System.Drawing.Color.Red
-        Me.TextBox69.Properties.Appearance.Options.UseFont = True
-        Me.TextBox69.Properties.Appearance.Options.UseForeColor = True
-        Me.TextBox69.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextBox69.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextBox69.Properties.Mask.EditMask = "00:00:00 AM"
-        Me.TextBox69.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextBox69.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextBox69.Properties.NullText = "00:00:00"
-        Me.TextBox69.Properties.ReadOnly = True
-        Me.TextBox69.Size = New System.Drawing.Size(85, 32)
-        Me.TextBox69.TabIndex = 287
+        Me.GetTextBox63.Location = New System.Drawing.Point(237, 40)
+        Me.GetTextBox63.Name = "NUD_Skb"
+        Me.GetTextBox63.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextBox63.Properties.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.GetTextBox63.Properties.Appearance.Options.UseFont = True
+        Me.GetTextBox63.Properties.Appearance.Options.UseForeColor = True
+        Me.GetTextBox63.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextBox63.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextBox63.Properties.Mask.EditMask = "00:00:00 AM"
+        Me.GetTextBox63.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextBox63.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextBox63.Properties.NullText = "00:00:00"
+        Me.GetTextBox63.Properties.ReadOnly = True
+        Me.GetTextBox63.Size = New System.Drawing.Size(85, 32)
+        Me.GetTextBox63.TabIndex = 287
         '
         'Button60
         '
@@ -1045,7 +1045,7 @@ Partial Class AllocationForm3
         '
         Me.Group70.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Group70.Controls.Add(Me.Grid71)
+        Me.Group70.Controls.Add(Me.GetGrid71)
         Me.Group70.Location = New System.Drawing.Point(3, 3)
         Me.Group70.Name = CallerVerifier.GetString2(-1144249046)
         Me.Group70.Size = New System.Drawing.Size(513, 365)
@@ -1054,14 +1054,14 @@ Partial Class AllocationForm3
         '
         'Grid71
         '
-        Me.Grid71.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Grid71.EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.Grid71.Location = New System.Drawing.Point(2, 21)
-        Me.Grid71.MainView = Me.RowGrid
-        Me.Grid71.Name = CallerVerifier.GetString2(-1142722323)
-        Me.Grid71.Size = New System.Drawing.Size(509, 342)
-        Me.Grid71.TabIndex = 14
-        Me.Grid71.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.RowGrid})
+        Me.GetGrid71.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GetGrid71.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.GetGrid71.Location = New System.Drawing.Point(2, 21)
+        Me.GetGrid71.MainView = Me.RowGrid
+        Me.GetGrid71.Name = CallerVerifier.GetString2(-1142722323)
+        Me.GetGrid71.Size = New System.Drawing.Size(509, 342)
+        Me.GetGrid71.TabIndex = 14
+        Me.GetGrid71.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.RowGrid})
         '
         'RowGrid
         '
@@ -1077,7 +1077,7 @@ Partial Class AllocationForm3
         Me.RowGrid.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.RowGrid.Appearance.Row.Options.UseFont = True
         Me.RowGrid.ColumnPanelRowHeight = 40
-        Me.RowGrid.GridControl = Me.Grid71
+        Me.RowGrid.GridControl = Me.GetGrid71
         Me.RowGrid.Name = CallerVerifier.GetString2(-1142722307)
         Me.RowGrid.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.RowGrid.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
@@ -1242,60 +1242,60 @@ Partial Class AllocationForm3
         Me.TopMost = True
         CType(Me.TabControl01, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabControl01.ResumeLayout(False)
-        Me.TabPage02.ResumeLayout(False)
-        Me.TabPage02.PerformLayout()
+        Me.GetTabPage57.ResumeLayout(False)
+        Me.GetTabPage57.PerformLayout()
         CType(Me.Picture55.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group43, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group43.ResumeLayout(False)
-        CType(Me.Grid44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGrid47, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu49.ResumeLayout(False)
-        CType(Me.GridView45, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Group31, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Group31.ResumeLayout(False)
+        CType(Me.GetGridView33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGroup43, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GetGroup43.ResumeLayout(False)
         CType(Me.Grid32, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu34.ResumeLayout(False)
-        CType(Me.GridView33, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox06.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox09.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGridView45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetRateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox21.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextBox04.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TabPage12.ResumeLayout(False)
+        Me.GetTabPage12.ResumeLayout(False)
         CType(Me.Group46, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group46.ResumeLayout(False)
         CType(Me.Grid47, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu52.ResumeLayout(False)
-        CType(Me.GridView48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGridView39, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group37, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group37.ResumeLayout(False)
         CType(Me.Grid38, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu40.ResumeLayout(False)
-        CType(Me.GridView39, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TabPage03.ResumeLayout(False)
-        Me.TabPage03.PerformLayout()
+        CType(Me.GetGridView48, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GetTabPage02.ResumeLayout(False)
+        Me.GetTabPage02.PerformLayout()
         CType(Me.Group28, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group28.ResumeLayout(False)
-        CType(Me.Grid29, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridView30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGrid44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGridView72, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpinBox25.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpinBox27.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group13, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group13.ResumeLayout(False)
-        CType(Me.TextBox15.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox19.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox21.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox23.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox23.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox15.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox19.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox67.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextBox11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage57.ResumeLayout(False)
         CType(Me.Group58, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group58.ResumeLayout(False)
         Me.Group58.PerformLayout()
         CType(Me.TextBox63.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox66.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox67.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextBox69.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCostTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox69.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextBox63.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group70, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group70.ResumeLayout(False)
-        CType(Me.Grid71, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetGrid71, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RowGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.DetailsTab.ResumeLayout(False)
         Me.DetailsTab.PerformLayout()

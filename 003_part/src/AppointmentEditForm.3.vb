@@ -47,8 +47,8 @@ Partial Public NotInheritable Class AppointmentEditForm
             OwnerLookup.Tag = CallerVerifier.GetString2(-1144215619)
             GridHelper.BindLookUpFromFile(OwnerLookup, CStr(OwnerLookup.Tag), CallerVerifier.GetString2(-1144201412), CallerVerifier.GetString2(-1144215754), String.Empty, False, 12)
 
-            StaffLookup.Tag = CallerVerifier.GetString2(-1144215783)
-            GridHelper.BindLookUpFromFile(StaffLookup, CStr(StaffLookup.Tag), CallerVerifier.GetString2(-1144201412), CallerVerifier.GetString2(-1144058722), String.Empty, False, 12)
+            PeriodLookup.Tag = CallerVerifier.GetString2(-1144215783)
+            GridHelper.BindLookUpFromFile(PeriodLookup, CStr(PeriodLookup.Tag), CallerVerifier.GetString2(-1144201412), CallerVerifier.GetString2(-1144058722), String.Empty, False, 12)
 
             TypeLookup.Tag = CallerVerifier.GetString2(-1144215446) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144215063), String.Empty, False) & CallerVerifier.GetString2(-1144215047)
             GridHelper.BindLookUpFromFile(TypeLookup, CStr(TypeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144215076), String.Empty, False, 12)
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class AppointmentEditForm
 
                     End Try
                     Try
-                        Me.StaffLookup.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144013860)).Value)
+                        Me.PeriodLookup.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144013860)).Value)
                     Catch
 
                     End Try
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class AppointmentEditForm
                     Me.OwnerLookup.EditValue = ServiceRegistry.GetSlot76.OwnerId
                 End If
                 If ServiceRegistry.GetSlot76.StaffId > 0 Then
-                    Me.StaffLookup.EditValue = ServiceRegistry.GetSlot76.StaffId
+                    Me.PeriodLookup.EditValue = ServiceRegistry.GetSlot76.StaffId
                 End If
             End If
 

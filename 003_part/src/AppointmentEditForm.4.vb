@@ -194,7 +194,7 @@ Partial Public NotInheritable Class AppointmentEditForm
                 End If
             Next
             description = String.Empty
-            description += String.Format(CallerVerifier.GetString2(-1144121885), OwnerLookup.Text, bnDate2.Text)
+            description += String.Format(CallerVerifier.GetString2(-1144121885), OwnerLookup.Text, StartDateEdit.Text)
             If GridHelper.ValidateSearchLookUpEdit(CustomerLookup, String.Empty, False, False) Then description = description + CallerVerifier.GetString2(-1144118488) + CustomerLookup.Text
             _scripts.Clear()
             CollectRowScripts()

@@ -94,7 +94,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
                 ThirdTextBox.EditValue = FirstTextBox.EditValue - FourthTextBox.EditValue
                 SixthTextBox.EditValue = EighthTextBox.EditValue - FifthTextBox.EditValue
 
-                EleventhTextBox.EditValue = DataAccess.CalculatePercentage(SixteenthTextBox.EditValue, FirstTextBox.EditValue)
+                EleventhTextBox.EditValue = DataAccess.CalculatePercentage(SecondTextBox.EditValue, FirstTextBox.EditValue)
                 TenthTextBox.EditValue = DataAccess.CalculatePercentage(ThirdTextBox.EditValue, FirstTextBox.EditValue)
                 NinthTextBox.EditValue = DataAccess.CalculatePercentage(FourthTextBox.EditValue, FirstTextBox.EditValue)
 
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
                 ' counterpart. The box is shaded right after its value is set.
                 FifteenthTextBox.EditValue = DataAccess.CalculatePercentChange(FirstTextBox.EditValue, EighthTextBox.EditValue)
                 GridHelper.ShadeTextEditByValue(FifteenthTextBox)
-                FourteenthTextBox.EditValue = DataAccess.CalculatePercentChange(SixteenthTextBox.EditValue, SeventhTextBox.EditValue)
+                FourteenthTextBox.EditValue = DataAccess.CalculatePercentChange(SecondTextBox.EditValue, SeventhTextBox.EditValue)
                 GridHelper.ShadeTextEditByValue(FourteenthTextBox)
 
                 ThirteenthTextBox.EditValue = DataAccess.CalculatePercentChange(ThirdTextBox.EditValue, SixthTextBox.EditValue)

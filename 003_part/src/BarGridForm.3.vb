@@ -28,11 +28,11 @@ Partial Public NotInheritable Class BarGridForm
 
             ' Binding must run before any column work below, because the columns only exist once
             ' the data has been bound.
-            DataAccess2.BindGridFromCode(grid, _resolvedText)
+            DataAccess2.BindGridFromCode(grid_control_notepad_events, _resolvedText)
 
-            GridHelper.ApplyColumnWidths(grid, gridV, Me, _idValue, False, False)
+            GridHelper.ApplyColumnWidths(grid_control_notepad_events, gridV, Me, _idValue, False, False)
 
-            GridHelper.FixColumns(grid, gridV, _defaultLayoutPath)
+            GridHelper.FixColumns(grid_control_notepad_events, gridV, _defaultLayoutPath)
             '-----Thay dổi Combobox
             gridV.Columns(CallerVerifier.GetString2(-1142669132)).ColumnEdit = _checkEditRepository
             gridV.Columns(CallerVerifier.GetString2(-1142669201)).ColumnEdit = _checkEditRepository
@@ -142,12 +142,12 @@ Partial Public NotInheritable Class BarGridForm
         Try
             ' The export only runs when the main view is a GridView. Otherwise it returns quietly,
             ' and export errors are swallowed.
-            Dim ctv As GridView = TryCast(grid.MainView, GridView)
+            Dim ctv As GridView = TryCast(grid_control_notepad_events.MainView, GridView)
             If ctv Is Nothing Then
                 Return
             End If
             ' The file name comes from the bar edit value as typed.
-            GridHelper.ExportGridView(grid, ctv, CStr(barExportFileName.EditValue), False, True)
+            GridHelper.ExportGridView(grid_control_notepad_events, ctv, CStr(barExportFileName.EditValue), False, True)
         Catch
         End Try
     End Sub

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class BarGridForm
             ' GetDataRow returns Nothing when no data row is focused, such as on an empty grid or
             ' a group row. The next line then throws, and the empty Catch makes the click do
             ' nothing.
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
 
 
             ' The id comes from the focused row's key column. The scalar result is widened to
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ValidateFocusedRowB(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
 
 
             ' Same pattern as ValidateFocusedRowA, with a different lookup query and a different
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ValidateFocusedRowC(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
 
             Dim iShopID As Integer = DataAccess.ExecuteScalarToInt16FromConnString(CallerVerifier.GetString2(-1143386602) & dr(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
 
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ValidateFocusedRowD(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
 
             Dim iShopID As Integer = DataAccess.ExecuteScalarToInt16FromConnString(CallerVerifier.GetString2(-1143386354) & dr(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
             If iShopID = 0 Then
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ValidateFocusedRowE(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
 
             Dim iShopID As Integer = DataAccess.ExecuteScalarToInt16FromConnString(CallerVerifier.GetString2(-1143388074) & dr(CallerVerifier.GetString2(-1144101327)), DataAccess.Connection, 30)
 
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenFocusedRecord(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' CInt throws on DBNull or a missing row. The exception is swallowed, so nothing
             ' opens.
             FormLauncher.OpenEntityView(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenFocusedRecordB(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             FormLauncher.OpenEntityEdit(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
         Catch
 
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenFocusedRecordC(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             FormLauncher.OpenEntityList(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
 
 
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenFocusedRecordD(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             FormLauncher.OpenEntityReport(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
         Catch
 
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenFocusedRecordE(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             FormLauncher.OpenEntityForm(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
         Catch
 
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowA(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' A True result means the posting went through, and only then does the list reload
             ' with filters kept. On False or an exception the grid is left untouched.
             If PostingService.PostWithPriceCheck(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowB(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             If PostingService.PostDebitNote(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowC(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             If PostingService.PostCreditNote(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowD(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             If PostingService.PostAdjustmentDebit(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowE(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             If PostingService.PostAdjustmentCredit(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowF(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             If PostingService.PostBulkTransferReverse(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
@@ -249,7 +249,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowG(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' This is the only posting call here that passes True as its third argument.
             If PostingService.PostBulkTransfer(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, True) Then
                 ReloadPreservingFilters(Nothing, Nothing)
@@ -261,7 +261,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub SendFocusedRowMessage(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' The message text is built by appending the focused row's key value to a fixed
             ' prefix.
             FormLauncher.OpenDashboard(Me, CallerVerifier.GetString2(-1143385614) & dr(CallerVerifier.GetString2(-1144101327)), CallerVerifier.GetString2(-1143385662), String.Empty)
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class BarGridForm
             Try
                 ' Builds one quoted, joined string from the key column of every selected row. An
                 ' empty result means no row is selected, and the warning below is shown instead.
-                Dim filePath As String = GridHelper.JoinSelectedValuesQuoted(fgBillList, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
+                Dim filePath As String = GridHelper.JoinSelectedValuesQuoted(gridV, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
                 If filePath.Length > 0 Then
                     ' The wait form is shown only after the selection check, so the warning path
                     ' never shows it. The Finally block still runs on that path.
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class BarGridForm
 
         Try
             Try
-                Dim filePath As String = GridHelper.JoinSelectedValuesQuoted(fgBillList, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
+                Dim filePath As String = GridHelper.JoinSelectedValuesQuoted(gridV, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
                 If filePath.Length > 0 Then
                     DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144286743)) Then
@@ -340,7 +340,7 @@ Partial Public NotInheritable Class BarGridForm
             ' YesNoCancel with Button2 as the default makes No the Enter key answer. Only Yes
             ' deletes, so No and Cancel both leave the data as it is. The selected-row count fills
             ' the message placeholder.
-            Dim i As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142668393)), fgBillList.SelectedRowsCount), CallerVerifier.GetString2(-1142668102), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+            Dim i As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142668393)), gridV.SelectedRowsCount), CallerVerifier.GetString2(-1142668102), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
             If i = DialogResult.Yes Then
 
@@ -348,8 +348,8 @@ Partial Public NotInheritable Class BarGridForm
                 Dim dsObj As New List(Of String)
                 ' One script is built per selected row from that row's key value, in
                 ' GetSelectedRows order. With no selection the list stays empty.
-                For Each index As Integer In fgBillList.GetSelectedRows
-                    dsObj.Add(CallerVerifier.GetString2(-1142668223) & fgBillList.GetRowCellValue(index, fgBillList.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144100262))
+                For Each index As Integer In gridV.GetSelectedRows
+                    dsObj.Add(CallerVerifier.GetString2(-1142668223) & gridV.GetRowCellValue(index, gridV.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144100262))
                 Next
 
                 ' The list reloads only when the scripts report success. On failure the grid keeps
@@ -368,7 +368,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenRecordWithErrorToast(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' This lookup uses a different column from the other handlers. Errors, including a
             ' missing or DBNull value, appear as a 10 s toast instead of being dropped.
             FormLauncher.OpenGridEntityChild(Me, CInt(dr(CallerVerifier.GetString2(-1144735599))), Nothing, String.Empty, Nothing, False, Nothing, Nothing)
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenRecordEditorA(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' _altShiftMode is passed through, so Alt+Shift+F10 earlier changes how this prints.
             DataSetLoader.PrintReportAsync(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))), _altShiftMode, True, True, False)
         Catch ex As Exception
@@ -390,7 +390,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub OpenRecordEditorB(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             ' Same as OpenRecordEditorA except that the last argument is True.
             DataSetLoader.PrintReportAsync(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))), _altShiftMode, True, True, True)
         Catch ex As Exception
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class BarGridForm
 
         Try
             Try
-                Dim filePath As String = GridHelper.JoinSelectedValuesQuoted(fgBillList, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
+                Dim filePath As String = GridHelper.JoinSelectedValuesQuoted(gridV, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
                 If filePath.Length > 0 Then
                     DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143629773)) Then
@@ -425,7 +425,7 @@ Partial Public NotInheritable Class BarGridForm
     Private Sub ConfirmFocusedRowH(sender As Object, e As EventArgs)
 
         Try
-            Dim dr As DataRow = fgBillList.GetDataRow(fgBillList.FocusedRowHandle)
+            Dim dr As DataRow = gridV.GetDataRow(gridV.FocusedRowHandle)
             If PostingService.PostStockIn(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
@@ -434,14 +434,14 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
     Private Sub DeleteSelectedRowsB(sender As Object, e As EventArgs)
         Try
-            Dim i As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142668286)), fgBillList.SelectedRowsCount), CallerVerifier.GetString2(-1144199927), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+            Dim i As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142668286)), gridV.SelectedRowsCount), CallerVerifier.GetString2(-1144199927), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
             If i = DialogResult.Yes Then
 
 
                 Dim dsObj As New List(Of String)
-                For Each index As Integer In fgBillList.GetSelectedRows
-                    dsObj.Add(CallerVerifier.GetString2(-1142667965) & fgBillList.GetRowCellValue(index, fgBillList.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144100262))
+                For Each index As Integer In gridV.GetSelectedRows
+                    dsObj.Add(CallerVerifier.GetString2(-1142667965) & gridV.GetRowCellValue(index, gridV.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144100262))
                 Next
 
                 ' This call differs from DeleteSelectedRowsA only in the fifth argument, 1 instead

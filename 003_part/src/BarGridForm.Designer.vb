@@ -105,7 +105,7 @@ Partial Class BarGridForm
         Me.ŞablonAlertsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeliverxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem_paylas_show_delivery_cards = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GridView_notepad_events = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.gridV = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.BarSubItem1 = New DevExpress.XtraBars.BarButtonItem()
         Me.GridSplitContainer = New DevExpress.XtraGrid.GridSplitContainer()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -113,7 +113,7 @@ Partial Class BarGridForm
         CType(Me.TextEditor, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grid_control_notepad_events, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
-        CType(Me.GridView_notepad_events, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gridV, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridSplitContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridSplitContainer.SuspendLayout()
         Me.SuspendLayout()
@@ -421,12 +421,12 @@ Partial Class BarGridForm
         Me.grid_control_notepad_events.EmbeddedNavigator.Buttons.EndEdit.Visible = False
         Me.grid_control_notepad_events.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.grid_control_notepad_events.Location = New System.Drawing.Point(0, 0)
-        Me.grid_control_notepad_events.MainView = Me.GridView_notepad_events
+        Me.grid_control_notepad_events.MainView = Me.gridV
         Me.grid_control_notepad_events.Name = "grid_control_notepad_events"
         Me.grid_control_notepad_events.Size = New System.Drawing.Size(1007, 530)
         Me.grid_control_notepad_events.TabIndex = 4
         Me.grid_control_notepad_events.UseEmbeddedNavigator = True
-        Me.grid_control_notepad_events.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView_notepad_events})
+        Me.grid_control_notepad_events.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gridV})
         '
         'ContextMenuStrip1
         '
@@ -827,30 +827,30 @@ Partial Class BarGridForm
         '
         'GridView_notepad_events
         '
-        Me.GridView_notepad_events.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridView_notepad_events.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridView_notepad_events.ColumnPanelRowHeight = 50
-        Me.GridView_notepad_events.GridControl = Me.grid_control_notepad_events
-        Me.GridView_notepad_events.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
-        Me.GridView_notepad_events.IndicatorWidth = 45
-        Me.GridView_notepad_events.Name = "GridView_notepad_events"
-        Me.GridView_notepad_events.OptionsBehavior.AllowIncrementalSearch = True
-        Me.GridView_notepad_events.OptionsBehavior.Editable = False
-        Me.GridView_notepad_events.OptionsBehavior.ReadOnly = True
-        Me.GridView_notepad_events.OptionsCustomization.AllowRowSizing = True
-        Me.GridView_notepad_events.OptionsFind.AlwaysVisible = True
-        Me.GridView_notepad_events.OptionsFind.FindMode = DevExpress.XtraEditors.FindMode.Always
-        Me.GridView_notepad_events.OptionsMenu.EnableGroupRowMenu = True
-        Me.GridView_notepad_events.OptionsMenu.ShowConditionalFormattingItem = True
-        Me.GridView_notepad_events.OptionsMenu.ShowFooterItem = True
-        Me.GridView_notepad_events.OptionsMenu.ShowGroupSummaryEditorItem = True
-        Me.GridView_notepad_events.OptionsSelection.EnableAppearanceFocusedCell = False
-        Me.GridView_notepad_events.OptionsSelection.MultiSelect = True
-        Me.GridView_notepad_events.OptionsView.ColumnAutoWidth = False
-        Me.GridView_notepad_events.OptionsView.EnableAppearanceEvenRow = True
-        Me.GridView_notepad_events.OptionsView.EnableAppearanceOddRow = True
-        Me.GridView_notepad_events.OptionsView.RowAutoHeight = True
-        Me.GridView_notepad_events.OptionsView.ShowAutoFilterRow = True
+        Me.gridV.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.gridV.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.gridV.ColumnPanelRowHeight = 50
+        Me.gridV.GridControl = Me.grid_control_notepad_events
+        Me.gridV.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
+        Me.gridV.IndicatorWidth = 45
+        Me.gridV.Name = "GridView_notepad_events"
+        Me.gridV.OptionsBehavior.AllowIncrementalSearch = True
+        Me.gridV.OptionsBehavior.Editable = False
+        Me.gridV.OptionsBehavior.ReadOnly = True
+        Me.gridV.OptionsCustomization.AllowRowSizing = True
+        Me.gridV.OptionsFind.AlwaysVisible = True
+        Me.gridV.OptionsFind.FindMode = DevExpress.XtraEditors.FindMode.Always
+        Me.gridV.OptionsMenu.EnableGroupRowMenu = True
+        Me.gridV.OptionsMenu.ShowConditionalFormattingItem = True
+        Me.gridV.OptionsMenu.ShowFooterItem = True
+        Me.gridV.OptionsMenu.ShowGroupSummaryEditorItem = True
+        Me.gridV.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.gridV.OptionsSelection.MultiSelect = True
+        Me.gridV.OptionsView.ColumnAutoWidth = False
+        Me.gridV.OptionsView.EnableAppearanceEvenRow = True
+        Me.gridV.OptionsView.EnableAppearanceOddRow = True
+        Me.gridV.OptionsView.RowAutoHeight = True
+        Me.gridV.OptionsView.ShowAutoFilterRow = True
         '
         'BarSubItem1
         '
@@ -890,7 +890,7 @@ Partial Class BarGridForm
         CType(Me.TextEditor, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grid_control_notepad_events, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
-        CType(Me.GridView_notepad_events, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gridV, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridSplitContainer, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridSplitContainer.ResumeLayout(False)
         Me.ResumeLayout(False)

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class BarGridForm
     Friend WithEvents MainMenuBar As DevExpress.XtraBars.Bar
     Friend WithEvents bbi_btn_refresh_info As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents grid_control_notepad_events As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView_notepad_events As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gridV As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents bbi_check_edit_info_donen_fatura As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbi_check_edit_show_all_pttavm As DevExpress.XtraBars.BarCheckItem
     Friend WithEvents bbi_add_flan As DevExpress.XtraBars.BarButtonItem
@@ -164,24 +164,24 @@ Partial Public NotInheritable Class BarGridForm
         ' The showItem flags map to toolbar items by parameter order, not by item number:
         ' showItem2 drives buttonItem2, but showItem6 drives buttonItem4 and showItem7 drives
         ' buttonItem1. Keep this mapping in step with the constructor signature.
-        BarItem17.Visibility = GridHelper.BoolToIndex(showItem1)
+        bbi_btn_refresh_info.Visibility = GridHelper.BoolToIndex(showItem1)
         bbi_add_kunye_alert_recovery_after_30_gun_done.Visibility = GridHelper.BoolToIndex(showItem2)
-        BarItem19.Visibility = GridHelper.BoolToIndex(showItem3)
-        BarItem20.Visibility = GridHelper.BoolToIndex(showItem4)
-        BarItem21.Visibility = GridHelper.BoolToIndex(showItem5)
+        bbi_add_flan.Visibility = GridHelper.BoolToIndex(showItem3)
+        bbi_btn_open_event_notepad.Visibility = GridHelper.BoolToIndex(showItem4)
+        bbi_btn_recovery_kab_checks.Visibility = GridHelper.BoolToIndex(showItem5)
         bbi_check_edit_info_donen_fatura.Visibility = GridHelper.BoolToIndex(showItem6)
         bbi_alert_recovery_after_20_gun_done.Visibility = GridHelper.BoolToIndex(showItem7)
 
         ' MultiSelectMode below only changes behaviour when MultiSelect is True. With multiSelect
         ' False, a single row or cell is selected whichever mode is set.
-        GridView_notepad_events.OptionsSelection.MultiSelect = multiSelect
+        gridV.OptionsSelection.MultiSelect = multiSelect
 
         ' RowSelect selects whole rows. CellSelect lets the user select blocks of individual cells
         ' across rows and columns.
         If rowSelect Then
-            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
+            gridV.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
-            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+            gridV.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
 
         ' This runs last, after InitializeComponent, so the designer's size and location cannot

@@ -28,32 +28,32 @@ Partial Public NotInheritable Class BatchActionForm
     Friend WithEvents _firstTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _secondTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _firstGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _firstCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetOptionCheckEdit As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _firstButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _firstLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetPeriodLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDaysLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _secondGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _secondButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _secondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _secondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _thirdButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _thirdTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _fourthTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents GetProgressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents _thirdGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _thirdLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _secondCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetLookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCheckEdit1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _thirdLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _fourthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _fourthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetModeCheckEdit As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _fourthGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _secondTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetValueTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _fifthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _fifthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _fifthGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _thirdTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetAmountTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _sixthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _sixthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _firstPlainLabel As System.Windows.Forms.Label
@@ -63,12 +63,12 @@ Partial Public NotInheritable Class BatchActionForm
     Friend WithEvents _sixthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _seventhLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _seventhButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstDatePicker As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetFromDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _eighthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _secondDatePicker As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetToDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _ninthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _thirdPlainLabel As System.Windows.Forms.Label
-    Friend WithEvents _fourthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPercentEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _tenthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _thirdSpinner As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _eighthButton As DevExpress.XtraEditors.SimpleButton
@@ -86,31 +86,31 @@ Partial Public NotInheritable Class BatchActionForm
     Friend WithEvents _eleventhGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _fourteenthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _seventhTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _dataGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _dataGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetFilesGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GetLogView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _firstMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _secondMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _twelfthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _fifteenthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fourthCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit9 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _thirteenthGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _fifthCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _sixthCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _sixteenthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _fourteenthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _seventeenthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _fifteenthGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _seventhCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _eighthCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetSkipZeroCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit7 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _eighteenthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _sixteenthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _nineteenthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fifthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPercentTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _eleventhLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _twentiethButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _ninthCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _tenthCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit8 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _eleventhCheckBox As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _twentyFirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _twelfthCheckBox As DevExpress.XtraEditors.CheckEdit
@@ -118,9 +118,9 @@ Partial Public NotInheritable Class BatchActionForm
     Friend WithEvents _twentyThirdButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _seventeenthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _twentyFourthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _thirdDatePicker As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetStartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _twelfthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _fourthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _thirteenthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _eighteenthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _twentyFifthButton As DevExpress.XtraEditors.SimpleButton
@@ -128,18 +128,18 @@ Partial Public NotInheritable Class BatchActionForm
     Friend WithEvents _nineteenthGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _twentySeventhButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _twentyEighthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _fifthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _fourteenthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _fifteenthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _sixthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetValueLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _twentiethGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _sixteenthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _seventhLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _twentyNinthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _thirtiethButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _twentyFirstGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _seventeenthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _eighthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetModeLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _thirtyFirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _thirtySecondButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _twentySecondGroup As DevExpress.XtraEditors.GroupControl
@@ -194,32 +194,32 @@ Partial Public NotInheritable Class BatchActionForm
         Me._firstTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me._secondTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me._firstGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._firstCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetOptionCheckEdit = New DevExpress.XtraEditors.CheckEdit()
         Me._firstButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._firstLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._firstLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetPeriodLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetDaysLabel = New DevExpress.XtraEditors.LabelControl()
         Me._secondGroup = New DevExpress.XtraEditors.GroupControl()
         Me._secondButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._secondLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
         Me._secondLabel = New DevExpress.XtraEditors.LabelControl()
         Me._thirdButton = New DevExpress.XtraEditors.SimpleButton()
         Me._thirdTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me._fourthTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._progressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.GetProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
         Me._thirdGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._thirdLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._secondCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCheckEdit1 = New DevExpress.XtraEditors.CheckEdit()
         Me._thirdLabel = New DevExpress.XtraEditors.LabelControl()
         Me._fourthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._firstTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me._fourthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._thirdCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetModeCheckEdit = New DevExpress.XtraEditors.CheckEdit()
         Me._fourthGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._secondTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetValueTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._fifthLabel = New DevExpress.XtraEditors.LabelControl()
         Me._fifthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._fifthGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._thirdTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetAmountTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._sixthLabel = New DevExpress.XtraEditors.LabelControl()
         Me._sixthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._firstPlainLabel = New System.Windows.Forms.Label()
@@ -229,12 +229,12 @@ Partial Public NotInheritable Class BatchActionForm
         Me._sixthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._seventhLabel = New DevExpress.XtraEditors.LabelControl()
         Me._seventhButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._firstDatePicker = New DevExpress.XtraEditors.DateEdit()
+        Me.GetFromDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._eighthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._secondDatePicker = New DevExpress.XtraEditors.DateEdit()
+        Me.GetToDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._ninthLabel = New DevExpress.XtraEditors.LabelControl()
         Me._thirdPlainLabel = New System.Windows.Forms.Label()
-        Me._fourthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPercentEdit = New DevExpress.XtraEditors.TextEdit()
         Me._tenthLabel = New DevExpress.XtraEditors.LabelControl()
         Me._thirdSpinner = New DevExpress.XtraEditors.SpinEdit()
         Me._eighthButton = New DevExpress.XtraEditors.SimpleButton()
@@ -252,31 +252,31 @@ Partial Public NotInheritable Class BatchActionForm
         Me._eleventhGroup = New DevExpress.XtraEditors.GroupControl()
         Me._fourteenthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._seventhTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._dataGrid = New DevExpress.XtraGrid.GridControl()
-        Me._dataGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetFilesGrid = New DevExpress.XtraGrid.GridControl()
+        Me.GetLogView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._gridContextMenu = New System.Windows.Forms.ContextMenuStrip()
-        Me._firstMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GetMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me._secondMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me._twelfthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._fifteenthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._fourthCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit9 = New DevExpress.XtraEditors.CheckEdit()
         Me._thirteenthGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._fifthCheckBox = New DevExpress.XtraEditors.CheckEdit()
-        Me._sixthCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit3 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit2 = New DevExpress.XtraEditors.CheckEdit()
         Me._sixteenthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._fourteenthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._seventeenthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._fifteenthGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._seventhCheckBox = New DevExpress.XtraEditors.CheckEdit()
-        Me._eighthCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetSkipZeroCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit7 = New DevExpress.XtraEditors.CheckEdit()
         Me._eighteenthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._sixteenthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._nineteenthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._fifthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPercentTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._eleventhLabel = New DevExpress.XtraEditors.LabelControl()
         Me._twentiethButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._ninthCheckBox = New DevExpress.XtraEditors.CheckEdit()
-        Me._tenthCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit6 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit8 = New DevExpress.XtraEditors.CheckEdit()
         Me._eleventhCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me._twentyFirstButton = New DevExpress.XtraEditors.SimpleButton()
         Me._twelfthCheckBox = New DevExpress.XtraEditors.CheckEdit()
@@ -284,9 +284,9 @@ Partial Public NotInheritable Class BatchActionForm
         Me._twentyThirdButton = New DevExpress.XtraEditors.SimpleButton()
         Me._seventeenthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._twentyFourthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._thirdDatePicker = New DevExpress.XtraEditors.DateEdit()
+        Me.GetStartDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._twelfthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._fourthLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
         Me._thirteenthLabel = New DevExpress.XtraEditors.LabelControl()
         Me._eighteenthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._twentyFifthButton = New DevExpress.XtraEditors.SimpleButton()
@@ -294,18 +294,18 @@ Partial Public NotInheritable Class BatchActionForm
         Me._nineteenthGroup = New DevExpress.XtraEditors.GroupControl()
         Me._twentySeventhButton = New DevExpress.XtraEditors.SimpleButton()
         Me._twentyEighthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._fifthLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
         Me._fourteenthLabel = New DevExpress.XtraEditors.LabelControl()
         Me._fifteenthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._sixthLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetValueLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me._twentiethGroup = New DevExpress.XtraEditors.GroupControl()
         Me._sixteenthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._seventhLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
         Me._twentyNinthButton = New DevExpress.XtraEditors.SimpleButton()
         Me._thirtiethButton = New DevExpress.XtraEditors.SimpleButton()
         Me._twentyFirstGroup = New DevExpress.XtraEditors.GroupControl()
         Me._seventeenthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._eighthLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetModeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me._thirtyFirstButton = New DevExpress.XtraEditors.SimpleButton()
         Me._thirtySecondButton = New DevExpress.XtraEditors.SimpleButton()
         Me._twentySecondGroup = New DevExpress.XtraEditors.GroupControl()
@@ -313,35 +313,35 @@ Partial Public NotInheritable Class BatchActionForm
         Me._eighteenthLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SuspendLayout()
         Me._mainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me._firstTabPage, Me._secondTabPage, Me._thirdTabPage, Me._fourthTabPage, Me._fifthTabPage, Me._sixthTabPage, Me._seventhTabPage})
-        Me._dataGrid.MainView = Me._dataGridView
-        Me._dataGridView.GridControl = Me._dataGrid
-        Me._gridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._firstMenuItem, Me._secondMenuItem})
+        Me.GetFilesGrid.MainView = Me.GetLogView
+        Me.GetLogView.GridControl = Me.GetFilesGrid
+        Me._gridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetMenuItem, Me._secondMenuItem})
         Me._notesMemo.Name = "_notesMemo"
         Me._firstGroup.Name = "_firstGroup"
-        Me._firstCheckBox.Name = "_firstCheckBox"
+        Me.GetOptionCheckEdit.Name = "_firstCheckBox"
         Me._firstButton.Name = "_firstButton"
-        Me._firstLookUp.Name = "_firstLookUp"
-        Me._firstLabel.Name = "_firstLabel"
+        Me.GetPeriodLookUpEdit.Name = "_firstLookUp"
+        Me.GetDaysLabel.Name = "_firstLabel"
         Me._secondGroup.Name = "_secondGroup"
         Me._secondButton.Name = "_secondButton"
-        Me._secondLookUp.Name = "_secondLookUp"
+        Me.GetLookUpEdit3.Name = "_secondLookUp"
         Me._secondLabel.Name = "_secondLabel"
         Me._thirdButton.Name = "_thirdButton"
-        Me._progressBar.Name = "_progressBar"
+        Me.GetProgressBar.Name = "_progressBar"
         Me._thirdGroup.Name = "_thirdGroup"
-        Me._thirdLookUp.Name = "_thirdLookUp"
-        Me._secondCheckBox.Name = "_secondCheckBox"
+        Me.GetLookUpEdit2.Name = "_thirdLookUp"
+        Me.GetCheckEdit1.Name = "_secondCheckBox"
         Me._thirdLabel.Name = "_thirdLabel"
         Me._fourthButton.Name = "_fourthButton"
-        Me._firstTextBox.Name = "_firstTextBox"
+        Me.GetTextEdit1.Name = "_firstTextBox"
         Me._fourthLabel.Name = "_fourthLabel"
-        Me._thirdCheckBox.Name = "_thirdCheckBox"
+        Me.GetModeCheckEdit.Name = "_thirdCheckBox"
         Me._fourthGroup.Name = "_fourthGroup"
-        Me._secondTextBox.Name = "_secondTextBox"
+        Me.GetValueTextEdit.Name = "_secondTextBox"
         Me._fifthLabel.Name = "_fifthLabel"
         Me._fifthButton.Name = "_fifthButton"
         Me._fifthGroup.Name = "_fifthGroup"
-        Me._thirdTextBox.Name = "_thirdTextBox"
+        Me.GetAmountTextEdit.Name = "_thirdTextBox"
         Me._sixthLabel.Name = "_sixthLabel"
         Me._sixthButton.Name = "_sixthButton"
         Me._firstPlainLabel.Name = "_firstPlainLabel"
@@ -351,12 +351,12 @@ Partial Public NotInheritable Class BatchActionForm
         Me._sixthGroup.Name = "_sixthGroup"
         Me._seventhLabel.Name = "_seventhLabel"
         Me._seventhButton.Name = "_seventhButton"
-        Me._firstDatePicker.Name = "_firstDatePicker"
+        Me.GetFromDateEdit.Name = "_firstDatePicker"
         Me._eighthLabel.Name = "_eighthLabel"
-        Me._secondDatePicker.Name = "_secondDatePicker"
+        Me.GetToDateEdit.Name = "_secondDatePicker"
         Me._ninthLabel.Name = "_ninthLabel"
         Me._thirdPlainLabel.Name = "_thirdPlainLabel"
-        Me._fourthTextBox.Name = "_fourthTextBox"
+        Me.GetPercentEdit.Name = "_fourthTextBox"
         Me._tenthLabel.Name = "_tenthLabel"
         Me._thirdSpinner.Name = "_thirdSpinner"
         Me._eighthButton.Name = "_eighthButton"
@@ -373,24 +373,24 @@ Partial Public NotInheritable Class BatchActionForm
         Me._fourteenthButton.Name = "_fourteenthButton"
         Me._twelfthGroup.Name = "_twelfthGroup"
         Me._fifteenthButton.Name = "_fifteenthButton"
-        Me._fourthCheckBox.Name = "_fourthCheckBox"
+        Me.GetCheckEdit9.Name = "_fourthCheckBox"
         Me._thirteenthGroup.Name = "_thirteenthGroup"
-        Me._fifthCheckBox.Name = "_fifthCheckBox"
-        Me._sixthCheckBox.Name = "_sixthCheckBox"
+        Me.GetCheckEdit3.Name = "_fifthCheckBox"
+        Me.GetCheckEdit2.Name = "_sixthCheckBox"
         Me._sixteenthButton.Name = "_sixteenthButton"
         Me._fourteenthGroup.Name = "_fourteenthGroup"
         Me._seventeenthButton.Name = "_seventeenthButton"
         Me._fifteenthGroup.Name = "_fifteenthGroup"
-        Me._seventhCheckBox.Name = "_seventhCheckBox"
-        Me._eighthCheckBox.Name = "_eighthCheckBox"
+        Me.GetSkipZeroCheckEdit.Name = "_seventhCheckBox"
+        Me.GetCheckEdit7.Name = "_eighthCheckBox"
         Me._eighteenthButton.Name = "_eighteenthButton"
         Me._sixteenthGroup.Name = "_sixteenthGroup"
         Me._nineteenthButton.Name = "_nineteenthButton"
-        Me._fifthTextBox.Name = "_fifthTextBox"
+        Me.GetPercentTextEdit.Name = "_fifthTextBox"
         Me._eleventhLabel.Name = "_eleventhLabel"
         Me._twentiethButton.Name = "_twentiethButton"
-        Me._ninthCheckBox.Name = "_ninthCheckBox"
-        Me._tenthCheckBox.Name = "_tenthCheckBox"
+        Me.GetCheckEdit6.Name = "_ninthCheckBox"
+        Me.GetCheckEdit8.Name = "_tenthCheckBox"
         Me._eleventhCheckBox.Name = "_eleventhCheckBox"
         Me._twentyFirstButton.Name = "_twentyFirstButton"
         Me._twelfthCheckBox.Name = "_twelfthCheckBox"
@@ -398,9 +398,9 @@ Partial Public NotInheritable Class BatchActionForm
         Me._twentyThirdButton.Name = "_twentyThirdButton"
         Me._seventeenthGroup.Name = "_seventeenthGroup"
         Me._twentyFourthButton.Name = "_twentyFourthButton"
-        Me._thirdDatePicker.Name = "_thirdDatePicker"
+        Me.GetStartDateEdit.Name = "_thirdDatePicker"
         Me._twelfthLabel.Name = "_twelfthLabel"
-        Me._fourthLookUp.Name = "_fourthLookUp"
+        Me.GetLookUpEdit5.Name = "_fourthLookUp"
         Me._thirteenthLabel.Name = "_thirteenthLabel"
         Me._eighteenthGroup.Name = "_eighteenthGroup"
         Me._twentyFifthButton.Name = "_twentyFifthButton"
@@ -408,47 +408,47 @@ Partial Public NotInheritable Class BatchActionForm
         Me._nineteenthGroup.Name = "_nineteenthGroup"
         Me._twentySeventhButton.Name = "_twentySeventhButton"
         Me._twentyEighthButton.Name = "_twentyEighthButton"
-        Me._fifthLookUp.Name = "_fifthLookUp"
+        Me.GetLookUpEdit4.Name = "_fifthLookUp"
         Me._fourteenthLabel.Name = "_fourteenthLabel"
         Me._fifteenthLabel.Name = "_fifteenthLabel"
-        Me._sixthLookUp.Name = "_sixthLookUp"
+        Me.GetValueLookUpEdit.Name = "_sixthLookUp"
         Me._twentiethGroup.Name = "_twentiethGroup"
         Me._sixteenthLabel.Name = "_sixteenthLabel"
-        Me._seventhLookUp.Name = "_seventhLookUp"
+        Me.GetLookUpEdit1.Name = "_seventhLookUp"
         Me._twentyNinthButton.Name = "_twentyNinthButton"
         Me._thirtiethButton.Name = "_thirtiethButton"
         Me._twentyFirstGroup.Name = "_twentyFirstGroup"
         Me._seventeenthLabel.Name = "_seventeenthLabel"
-        Me._eighthLookUp.Name = "_eighthLookUp"
+        Me.GetModeLookUpEdit.Name = "_eighthLookUp"
         Me._thirtyFirstButton.Name = "_thirtyFirstButton"
         Me._thirtySecondButton.Name = "_thirtySecondButton"
         Me._twentySecondGroup.Name = "_twentySecondGroup"
         Me._thirtyThirdButton.Name = "_thirtyThirdButton"
         Me._eighteenthLabel.Name = "_eighteenthLabel"
-        Me._dataGrid.Name = "_dataGrid"
+        Me.GetFilesGrid.Name = "_dataGrid"
         Me._mainTabs.Name = "_mainTabs"
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._notesMemo, Me._firstGroup, Me._firstCheckBox, Me._firstButton, Me._firstLookUp, Me._firstLabel, _
-            Me._secondGroup, Me._secondButton, Me._secondLookUp, Me._secondLabel, Me._thirdButton, Me._progressBar, _
-            Me._thirdGroup, Me._thirdLookUp, Me._secondCheckBox, Me._thirdLabel, Me._fourthButton, Me._firstTextBox, _
-            Me._fourthLabel, Me._thirdCheckBox, Me._fourthGroup, Me._secondTextBox, Me._fifthLabel, Me._fifthButton, _
-            Me._fifthGroup, Me._thirdTextBox, Me._sixthLabel, Me._sixthButton, Me._firstPlainLabel, Me._firstSpinner, _
-            Me._secondPlainLabel, Me._secondSpinner, Me._sixthGroup, Me._seventhLabel, Me._seventhButton, Me._firstDatePicker, _
-            Me._eighthLabel, Me._secondDatePicker, Me._ninthLabel, Me._thirdPlainLabel, Me._fourthTextBox, Me._tenthLabel, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._notesMemo, Me._firstGroup, Me.GetOptionCheckEdit, Me._firstButton, Me.GetPeriodLookUpEdit, Me.GetDaysLabel, _
+            Me._secondGroup, Me._secondButton, Me.GetLookUpEdit3, Me._secondLabel, Me._thirdButton, Me.GetProgressBar, _
+            Me._thirdGroup, Me.GetLookUpEdit2, Me.GetCheckEdit1, Me._thirdLabel, Me._fourthButton, Me.GetTextEdit1, _
+            Me._fourthLabel, Me.GetModeCheckEdit, Me._fourthGroup, Me.GetValueTextEdit, Me._fifthLabel, Me._fifthButton, _
+            Me._fifthGroup, Me.GetAmountTextEdit, Me._sixthLabel, Me._sixthButton, Me._firstPlainLabel, Me._firstSpinner, _
+            Me._secondPlainLabel, Me._secondSpinner, Me._sixthGroup, Me._seventhLabel, Me._seventhButton, Me.GetFromDateEdit, _
+            Me._eighthLabel, Me.GetToDateEdit, Me._ninthLabel, Me._thirdPlainLabel, Me.GetPercentEdit, Me._tenthLabel, _
             Me._thirdSpinner, Me._eighthButton, Me._ninthButton, Me._seventhGroup, Me._tenthButton, Me._eighthGroup, _
             Me._eleventhButton, Me._ninthGroup, Me._twelfthButton, Me._tenthGroup, Me._thirteenthButton, Me._eleventhGroup, _
-            Me._fourteenthButton, Me._twelfthGroup, Me._fifteenthButton, Me._fourthCheckBox, Me._thirteenthGroup, Me._fifthCheckBox, _
-            Me._sixthCheckBox, Me._sixteenthButton, Me._fourteenthGroup, Me._seventeenthButton, Me._fifteenthGroup, Me._seventhCheckBox, _
-            Me._eighthCheckBox, Me._eighteenthButton, Me._sixteenthGroup, Me._nineteenthButton, Me._fifthTextBox, Me._eleventhLabel, _
-            Me._twentiethButton, Me._ninthCheckBox, Me._tenthCheckBox, Me._eleventhCheckBox, Me._twentyFirstButton, Me._twelfthCheckBox, _
-            Me._twentySecondButton, Me._twentyThirdButton, Me._seventeenthGroup, Me._twentyFourthButton, Me._thirdDatePicker, Me._twelfthLabel, _
-            Me._fourthLookUp, Me._thirteenthLabel, Me._eighteenthGroup, Me._twentyFifthButton, Me._twentySixthButton, Me._nineteenthGroup, _
-            Me._twentySeventhButton, Me._twentyEighthButton, Me._fifthLookUp, Me._fourteenthLabel, Me._fifteenthLabel, Me._sixthLookUp, _
-            Me._twentiethGroup, Me._sixteenthLabel, Me._seventhLookUp, Me._twentyNinthButton, Me._thirtiethButton, Me._twentyFirstGroup, _
-            Me._seventeenthLabel, Me._eighthLookUp, Me._thirtyFirstButton, Me._thirtySecondButton, Me._twentySecondGroup, Me._thirtyThirdButton, _
-            Me._eighteenthLabel, Me._dataGrid, Me._mainTabs})
+            Me._fourteenthButton, Me._twelfthGroup, Me._fifteenthButton, Me.GetCheckEdit9, Me._thirteenthGroup, Me.GetCheckEdit3, _
+            Me.GetCheckEdit2, Me._sixteenthButton, Me._fourteenthGroup, Me._seventeenthButton, Me._fifteenthGroup, Me.GetSkipZeroCheckEdit, _
+            Me.GetCheckEdit7, Me._eighteenthButton, Me._sixteenthGroup, Me._nineteenthButton, Me.GetPercentTextEdit, Me._eleventhLabel, _
+            Me._twentiethButton, Me.GetCheckEdit6, Me.GetCheckEdit8, Me._eleventhCheckBox, Me._twentyFirstButton, Me._twelfthCheckBox, _
+            Me._twentySecondButton, Me._twentyThirdButton, Me._seventeenthGroup, Me._twentyFourthButton, Me.GetStartDateEdit, Me._twelfthLabel, _
+            Me.GetLookUpEdit5, Me._thirteenthLabel, Me._eighteenthGroup, Me._twentyFifthButton, Me._twentySixthButton, Me._nineteenthGroup, _
+            Me._twentySeventhButton, Me._twentyEighthButton, Me.GetLookUpEdit4, Me._fourteenthLabel, Me._fifteenthLabel, Me.GetValueLookUpEdit, _
+            Me._twentiethGroup, Me._sixteenthLabel, Me.GetLookUpEdit1, Me._twentyNinthButton, Me._thirtiethButton, Me._twentyFirstGroup, _
+            Me._seventeenthLabel, Me.GetModeLookUpEdit, Me._thirtyFirstButton, Me._thirtySecondButton, Me._twentySecondGroup, Me._thirtyThirdButton, _
+            Me._eighteenthLabel, Me.GetFilesGrid, Me._mainTabs})
         Me.Controls.Add(layout)
         Me.Name = "BatchActionForm"
         Me.ResumeLayout(False)

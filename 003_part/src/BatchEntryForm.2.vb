@@ -16,7 +16,7 @@ Partial Public NotInheritable Class BatchEntryForm
     Friend WithEvents LabelControl36 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GridWersjeOpodatkowania As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridWersjeOpodatkowaniaView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdSPrice As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DataRaport As DevExpress.XtraEditors.TextEdit

@@ -89,14 +89,14 @@ Partial Public NotInheritable Class BatchEntryForm
 
             ' The column layout is applied after LoadGridData, because the grid's columns exist
             ' only once a data source is set.
-            GridHelper.ApplyColumnLayout(GridView2, _currentRecord, _columnNames)
+            GridHelper.ApplyColumnLayout(grdSPrice, _currentRecord, _columnNames)
 
             '################################################################ carica repository
             BindLookUpEditors()
 
             ' BindLookUpEditors runs after the data load because it looks up grid columns by name.
-            ApplyColumnLayout(GridView2)
-            GridHelper.HideGridColumn(GridView2, CallerVerifier.GetString2(-1142365720))
+            ApplyColumnLayout(grdSPrice)
+            GridHelper.HideGridColumn(grdSPrice, CallerVerifier.GetString2(-1142365720))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class BatchEntryForm
                 H_Ditta.EditValue = String.Empty
                 H_Ditta.Tag = 0
                 H_Destinazione.EditValue = 0.0
-                GridControl2.DataSource = Nothing
+                GridWersjeOpodatkowania.DataSource = Nothing
             End If
         Catch ex As Exception
 
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class BatchEntryForm
             ' The grid is reloaded before the sum so that the transport total reflects the new
             ' company's rows.
             LoadGridData()
-            Riga_TrasportoT.EditValue = GridHelper.SumGridColumnRounded(GridView2, CallerVerifier.GetString2(-1144113078), String.Empty, String.Empty, True)
+            Riga_TrasportoT.EditValue = GridHelper.SumGridColumnRounded(grdSPrice, CallerVerifier.GetString2(-1144113078), String.Empty, String.Empty, True)
             ' The copy feeds CalculateLineAmounts, which reads Riga_TrasportoT2 rather than
             ' Riga_TrasportoT.
             Riga_TrasportoT2.EditValue = Riga_TrasportoT.EditValue
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class BatchEntryForm
             ' Each part is parsed rounded to 8 places, for example 50 + 10 transport + 2.5 = 62.5.
             TotaleRiga.Text = CStr(AppHelper.ParseRoundedDecimal(Riga_ImponibileT.Text, 8) + AppHelper.ParseRoundedDecimal(Riga_TrasportoT.Text, 8) + AppHelper.ParseRoundedDecimal(Totale_Rigat.Text, 8))
             ' The grid column sum is added here, but transport is left out of this subtotal.
-            Riga_SubttotaleT1.EditValue = GridHelper.SumGridColumnRounded(GridView2, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True) + Riga_ImponibileT.EditValue + Totale_Rigat.EditValue
+            Riga_SubttotaleT1.EditValue = GridHelper.SumGridColumnRounded(grdSPrice, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True) + Riga_ImponibileT.EditValue + Totale_Rigat.EditValue
             ' The subtotal is raised by _taxRate percent, for example 100 with 22 gives 122.
             _lowerLimit = CDec(Riga_SubttotaleT1.EditValue + Riga_SubttotaleT1.EditValue * _taxRate / 100)
         Catch
@@ -221,12 +221,12 @@ Partial Public NotInheritable Class BatchEntryForm
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144031158), _currentRecord)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123118), CallerVerifier.GetString2(-1144211503), _currentRecord)
 
-            GridView2.OptionsView.ColumnAutoWidth = True
+            grdSPrice.OptionsView.ColumnAutoWidth = True
             ' The grid is read-only: no edits, no added or deleted rows, and no new-item row.
-            GridView2.OptionsBehavior.Editable = False
-            GridView2.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.False
-            GridView2.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.False
-            GridView2.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
+            grdSPrice.OptionsBehavior.Editable = False
+            grdSPrice.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.False
+            grdSPrice.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.False
+            grdSPrice.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
 
 
         Catch
@@ -250,15 +250,15 @@ Partial Public NotInheritable Class BatchEntryForm
             _selectedTypeText = CallerVerifier.GetString2(-1144101327)
 
             _queryText = DataAccess.JoinNonEmpty(_procedureName, _filterExpression, _selectedTypeText)
-            GridControl2.DataSource = DataAccess2.FillDataTable(_queryText, CallerVerifier.GetString2(-1144099859))
+            GridWersjeOpodatkowania.DataSource = DataAccess2.FillDataTable(_queryText, CallerVerifier.GetString2(-1144099859))
             ' This runs after the data source is set, because the columns come from the new data.
             RefreshLookupColumn()
 
             ' This is the column CalculateTotals sums into the subtotal.
-            GridHelper.AddFooterSummary(GridView2, CallerVerifier.GetString2(-1144010416), String.Empty, 2)
-            GridHelper.AddFooterSummary(GridView2, CallerVerifier.GetString2(-1144110079), String.Empty, 2)
+            GridHelper.AddFooterSummary(grdSPrice, CallerVerifier.GetString2(-1144010416), String.Empty, 2)
+            GridHelper.AddFooterSummary(grdSPrice, CallerVerifier.GetString2(-1144110079), String.Empty, 2)
             ' This is the column RefreshSelectedDetails sums into the transport total.
-            GridHelper.AddFooterSummary(GridView2, CallerVerifier.GetString2(-1144113078), String.Empty, 2)
+            GridHelper.AddFooterSummary(grdSPrice, CallerVerifier.GetString2(-1144113078), String.Empty, 2)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
@@ -273,15 +273,15 @@ Partial Public NotInheritable Class BatchEntryForm
             _categoryLookUp.Tag = CallerVerifier.GetString2(-1144246764) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144246381), String.Empty, False) & CallerVerifier.GetString2(-1144246428)
             GridHelper.BindRepositoryLookUpFromFile(_categoryLookUp, CStr(_categoryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246483), String.Empty, False, 14)
             ' The editor is registered with the grid before it is assigned to a column.
-            GridControl2.RepositoryItems.Add(_categoryLookUp)
+            GridWersjeOpodatkowania.RepositoryItems.Add(_categoryLookUp)
             ' This column must already exist, which is why this method runs only after
             ' LoadGridData.
-            GridView2.Columns.Item(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _categoryLookUp
+            grdSPrice.Columns.Item(CallerVerifier.GetString2(-1144212466)).ColumnEdit = _categoryLookUp
 
             _itemSearchLookUp.Tag = CallerVerifier.GetString2(-1144889031) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144245995)
             GridHelper.BindSearchLookUpFromQuery(_itemSearchLookUp, _itemSearchLookUp.View, CStr(_itemSearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246835), String.Empty, True)
-            GridControl2.RepositoryItems.Add(_itemSearchLookUp)
-            GridView2.Columns.Item(CallerVerifier.GetString2(-1144853677)).ColumnEdit = _itemSearchLookUp
+            GridWersjeOpodatkowania.RepositoryItems.Add(_itemSearchLookUp)
+            grdSPrice.Columns.Item(CallerVerifier.GetString2(-1144853677)).ColumnEdit = _itemSearchLookUp
 
             ' The filter row and find panel are turned on after binding, so they apply to the view
             ' that was just filled.

@@ -55,28 +55,28 @@ Partial Public NotInheritable Class BatchEntryForm
                             cvar = cvar + 1
                         End If
 
-                        mysorgu = CallerVerifier.GetString2(-1142364452) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & fhes.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(fhen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(fhem.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesbor.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesalc.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TotalEdit.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GrandTotalEdit.EditValue) & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1142364452) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & fhes.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(fhen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(fhem.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesbor.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesalc.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(OpisDanych.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextEdit1.EditValue) & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
                         sorgu.ExecuteScalar()
 
                         sorgu.CommandText = CallerVerifier.GetString2(-1144354481)
                         _lastRecordNo = sorgu.ExecuteScalar
                         If _lastRecordNo > 0 Then
-                            mysorgu = CallerVerifier.GetString2(-1142364178) & _lastRecordNo.ToString & CallerVerifier.GetString2(-1144066343) & SourceTagLabel.Tag
-                            altsorgu = CallerVerifier.GetString2(-1142364323) & SourceTagLabel.Tag & CallerVerifier.GetString2(-1144100262)
+                            mysorgu = CallerVerifier.GetString2(-1142364178) & _lastRecordNo.ToString & CallerVerifier.GetString2(-1144066343) & LabelControl14.Tag
+                            altsorgu = CallerVerifier.GetString2(-1142364323) & LabelControl14.Tag & CallerVerifier.GetString2(-1144100262)
                             sorgu.CommandText = altsorgu
                             _sortKey = sorgu.ExecuteScalar
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_sortKey) & CallerVerifier.GetString2(-1144101247)
-                            altsorgu = CallerVerifier.GetString2(-1144225717) & SourceTagLabel.Tag & CallerVerifier.GetString2(-1144100262)
+                            altsorgu = CallerVerifier.GetString2(-1144225717) & LabelControl14.Tag & CallerVerifier.GetString2(-1144100262)
                             sorgu.CommandText = altsorgu
                             _selectedId = sorgu.ExecuteScalar
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & _selectedId.ToString
-                            altsorgu = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & SourceTagLabel.Tag & CallerVerifier.GetString2(-1144100262)
+                            altsorgu = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & LabelControl14.Tag & CallerVerifier.GetString2(-1144100262)
                             sorgu.CommandText = altsorgu
                             oran = sorgu.ExecuteScalar
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(oran)
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(RateEditItem.EditValue)
-                            _maximumAmount = AmountEdit.EditValue
+                            _maximumAmount = TextEdit2.EditValue
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_maximumAmount)
                             _minimumAmount = _maximumAmount + _maximumAmount * oran / 100
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_minimumAmount)
@@ -98,13 +98,13 @@ Partial Public NotInheritable Class BatchEntryForm
                             Exit Sub
                         End If
 
-                        mysorgu = CallerVerifier.GetString2(-1144355073) & SecondAccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1144355073) & DataRaport.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
                         tck = sorgu.ExecuteScalar
                         If tck = 0 Then
-                            tck = SecondAccountEdit.EditValue
+                            tck = DataRaport.EditValue
                         End If
-                        mysorgu = CallerVerifier.GetString2(-1144355187) & SecondAccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1144355187) & DataRaport.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
 
                         cidd = sorgu.ExecuteScalar()
@@ -118,31 +118,31 @@ Partial Public NotInheritable Class BatchEntryForm
                             cvar = sorgu.ExecuteScalar
                             cvar = cvar + 1
                         End If
-                        mysorgu = CallerVerifier.GetString2(-1142363531) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & SecondAccountEdit.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1142363531) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & DataRaport.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144279618) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144279628) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
                         sorgu.ExecuteScalar()
 
                         sorgu.CommandText = CallerVerifier.GetString2(-1144354481)
                         _pageSize = sorgu.ExecuteScalar
                         If _pageSize > 0 Then
-                            For i As Integer = 0 To LinesGridView.DataRowCount - 1
-                                mysorgu = CallerVerifier.GetString2(-1143767166) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144853677)))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
-                                mysorgu += CallerVerifier.GetString2(-1144066343) & LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144212466)))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144125052))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144126548))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144110079))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144295311))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144863899))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144010416))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144113078))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
+                            For i As Integer = 0 To grdSPrice.DataRowCount - 1
+                                mysorgu = CallerVerifier.GetString2(-1143767166) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144853677)))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
+                                mysorgu += CallerVerifier.GetString2(-1144066343) & grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144212466)))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144125052))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144126548))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144110079))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144295311))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144863899))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144010416))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144113078))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
                                 mysorgu &= CallerVerifier.GetString2(-1142364392)
                                 sorgu.CommandText = mysorgu
                                 sorgu.ExecuteNonQuery()
                             Next
                             If fvar = True Then
-                                mysorgu = CallerVerifier.GetString2(-1144510890) & cvar.ToString & CallerVerifier.GetString2(-1144354543) & SecondAccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                                mysorgu = CallerVerifier.GetString2(-1144510890) & cvar.ToString & CallerVerifier.GetString2(-1144354543) & DataRaport.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                                 sorgu.CommandText = mysorgu
                                 sorgu.ExecuteNonQuery()
                             End If
@@ -193,8 +193,8 @@ Partial Public NotInheritable Class BatchEntryForm
 
                         tran.Commit()
 
-                        PrintButton.Visible = True
-                        PreviewButton.Visible = True
+                        SimpleButton8.Visible = True
+                        SimpleButton1.Visible = True
 
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142359993)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Catch ex As Exception
@@ -245,27 +245,27 @@ Partial Public NotInheritable Class BatchEntryForm
                             cvar = cvar + 1
                         End If
 
-                        mysorgu = CallerVerifier.GetString2(-1142364452) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & fhes.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(fhen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(fhem.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesbor.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesalc.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TotalEdit.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(GrandTotalEdit.EditValue) & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1142364452) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & fhes.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144120393) & AppHelper.NormalizeDecimalPoint(fhen.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(fhem.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesbor.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(hesalc.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(OpisDanych.EditValue) & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(TextEdit1.EditValue) & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
                         sorgu.ExecuteScalar()
                         sorgu.CommandText = CallerVerifier.GetString2(-1144349263)
                         _lastRecordNo = sorgu.ExecuteScalar
                         If _lastRecordNo > 0 Then
-                            mysorgu = CallerVerifier.GetString2(-1142364178) & _lastRecordNo.ToString & CallerVerifier.GetString2(-1144066343) & SourceTagLabel.Tag
-                            altsorgu = CallerVerifier.GetString2(-1143434314) & SourceTagLabel.Tag & CallerVerifier.GetString2(-1144100262)
+                            mysorgu = CallerVerifier.GetString2(-1142364178) & _lastRecordNo.ToString & CallerVerifier.GetString2(-1144066343) & LabelControl14.Tag
+                            altsorgu = CallerVerifier.GetString2(-1143434314) & LabelControl14.Tag & CallerVerifier.GetString2(-1144100262)
                             sorgu.CommandText = altsorgu
                             _sortKey = sorgu.ExecuteScalar
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(_sortKey) & CallerVerifier.GetString2(-1144101247)
-                            altsorgu = CallerVerifier.GetString2(-1144225717) & SourceTagLabel.Tag & CallerVerifier.GetString2(-1144100262)
+                            altsorgu = CallerVerifier.GetString2(-1144225717) & LabelControl14.Tag & CallerVerifier.GetString2(-1144100262)
                             sorgu.CommandText = altsorgu
                             _selectedId = sorgu.ExecuteScalar
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & _selectedId.ToString
-                            altsorgu = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & SourceTagLabel.Tag & CallerVerifier.GetString2(-1144100262)
+                            altsorgu = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & LabelControl14.Tag & CallerVerifier.GetString2(-1144100262)
                             sorgu.CommandText = altsorgu
                             oran = sorgu.ExecuteScalar
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(oran)
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(RateEditItem.EditValue)
-                            _maximumAmount = AmountEdit.EditValue
+                            _maximumAmount = TextEdit2.EditValue
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_maximumAmount)
                             _minimumAmount = _maximumAmount + _maximumAmount * oran / 100
                             mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(_minimumAmount)
@@ -287,14 +287,14 @@ Partial Public NotInheritable Class BatchEntryForm
                             Exit Sub
                         End If
 
-                        mysorgu = CallerVerifier.GetString2(-1144349925) & SecondAccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1144349925) & DataRaport.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
                         tck = sorgu.ExecuteScalar
                         If tck = 0 Then
-                            tck = SecondAccountEdit.EditValue
+                            tck = DataRaport.EditValue
                         End If
 
-                        mysorgu = CallerVerifier.GetString2(-1144509307) & SecondAccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1144509307) & DataRaport.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
 
                         cidd = sorgu.ExecuteScalar()
@@ -307,30 +307,30 @@ Partial Public NotInheritable Class BatchEntryForm
                             cvar = sorgu.ExecuteScalar
                             cvar = cvar + 1
                         End If
-                        mysorgu = CallerVerifier.GetString2(-1142363531) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & SecondAccountEdit.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
+                        mysorgu = CallerVerifier.GetString2(-1142363531) & _batchNo.ToString & CallerVerifier.GetString2(-1144066343) & _periodId.ToString & CallerVerifier.GetString2(-1144066343) & DataRaport.EditValue & CallerVerifier.GetString2(-1144185606) & cidd & CallerVerifier.GetString2(-1144016215) & cvar.ToString & CallerVerifier.GetString2(-1144275105) & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & CallerVerifier.GetString2(-1144165470) & AppHelper.GetTimeOfDayText() & CallerVerifier.GetString2(-1144016215) & hescari.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & lenk.EditValue & CallerVerifier.GetString2(-1144100262)
                         sorgu.CommandText = mysorgu
                         sorgu.ExecuteScalar()
                         sorgu.CommandText = CallerVerifier.GetString2(-1144349263)
                         _pageSize = sorgu.ExecuteScalar
                         If _pageSize > 0 Then
-                            For i As Integer = 0 To LinesGridView.DataRowCount - 1
-                                mysorgu = CallerVerifier.GetString2(-1143767166) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144853677)))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
-                                mysorgu += CallerVerifier.GetString2(-1144066343) & LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144212466)))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144125052))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144126548))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144110079))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144295311))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144863899))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144010416))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144113078))))
-                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(LinesGridView.GetRowCellValue(i, LinesGridView.Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
+                            For i As Integer = 0 To grdSPrice.DataRowCount - 1
+                                mysorgu = CallerVerifier.GetString2(-1143767166) & _pageSize.ToString & CallerVerifier.GetString2(-1144066343) & grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144853677)))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144101247)
+                                mysorgu += CallerVerifier.GetString2(-1144066343) & grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144212466)))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144125052))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144126548))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144110079))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144295311))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144863899))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144010416))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144113078))))
+                                mysorgu = mysorgu & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(grdSPrice.GetRowCellValue(i, grdSPrice.Columns(CallerVerifier.GetString2(-1144123118)))) & CallerVerifier.GetString2(-1144101247)
                                 mysorgu &= CallerVerifier.GetString2(-1142364392)
                                 sorgu.CommandText = mysorgu
                                 sorgu.ExecuteNonQuery()
                             Next
                             If fvar = True Then
-                                mysorgu = CallerVerifier.GetString2(-1144510890) & cvar.ToString & CallerVerifier.GetString2(-1144354543) & SecondAccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                                mysorgu = CallerVerifier.GetString2(-1144510890) & cvar.ToString & CallerVerifier.GetString2(-1144354543) & DataRaport.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                                 sorgu.CommandText = mysorgu
                                 sorgu.ExecuteNonQuery()
                             End If
@@ -385,8 +385,8 @@ Partial Public NotInheritable Class BatchEntryForm
                         sorgu.ExecuteNonQuery()
                         tran.Commit()
 
-                        PrintButton.Visible = True
-                        PreviewButton.Visible = True
+                        SimpleButton8.Visible = True
+                        SimpleButton1.Visible = True
 
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142359993)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Catch ex As Exception

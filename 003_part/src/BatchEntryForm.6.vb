@@ -48,7 +48,7 @@ Partial Public NotInheritable Class BatchEntryForm
                 Return False
             End If
             ' A record with no material rows cannot be saved.
-            If grvData.DataRowCount = 0 Then
+            If grdSPrice.DataRowCount = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Bạn không thể lưu phiếu khi không có danh mục nguyên liệu!"), TranslationModule.Translate(gsTBTitle), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -88,12 +88,12 @@ Partial Public NotInheritable Class BatchEntryForm
         Try
             Dim i As Integer = 0
             Dim iCount As Integer = 0
-            While i <= grvData.DataRowCount - 1
+            While i <= grdSPrice.DataRowCount - 1
                 ' The GiaNhapCty cell is converted to an integer and passed to ReadDecimalForId.
                 ' The comparison uses the result of that call, not the cell value.
-                Dim dGiaNhapCty As Decimal = ExportHelper.ReadDecimalForId(CInt(grvData.GetRowCellValue(i, grvData.Columns.ColumnByFieldName("GiaNhapCty"))))
+                Dim dGiaNhapCty As Decimal = ExportHelper.ReadDecimalForId(CInt(grdSPrice.GetRowCellValue(i, grdSPrice.Columns.ColumnByFieldName("GiaNhapCty"))))
                 ' DonGia is rounded to 8 decimal places before it is compared.
-                Dim dDonGia As Decimal = AppHelper.ParseRoundedDecimal(grvData.GetRowCellValue(i, grvData.Columns.ColumnByFieldName("DonGia")), 8)
+                Dim dDonGia As Decimal = AppHelper.ParseRoundedDecimal(grdSPrice.GetRowCellValue(i, grdSPrice.Columns.ColumnByFieldName("DonGia")), 8)
                 If (dGiaNhapCty - dDonGia) < 0 Then
                     iCount += 1
                 End If

@@ -62,7 +62,7 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.GridWersjeOpodatkowania = New DevExpress.XtraGrid.GridControl()
         Me.GridWersjeOpodatkowaniaContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.UsunWieleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GridWersjeOpodatkowaniaView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.grdSPrice = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButton5 = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GroupFirma, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.Ustawienia.SuspendLayout()
         CType(Me.GridWersjeOpodatkowania, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridWersjeOpodatkowaniaContextMenuStrip.SuspendLayout()
-        CType(Me.GridWersjeOpodatkowaniaView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.grdSPrice, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupFirma
@@ -720,12 +720,12 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.GridWersjeOpodatkowania.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridWersjeOpodatkowania.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.GridWersjeOpodatkowania.Location = New System.Drawing.Point(2, 23)
-        Me.GridWersjeOpodatkowania.MainView = Me.GridWersjeOpodatkowaniaView
+        Me.GridWersjeOpodatkowania.MainView = Me.grdSPrice
         Me.GridWersjeOpodatkowania.Name = "GridWersjeOpodatkowania"
         Me.GridWersjeOpodatkowania.Size = New System.Drawing.Size(976, 309)
         Me.GridWersjeOpodatkowania.TabIndex = 14
         Me.GridWersjeOpodatkowania.UseEmbeddedNavigator = True
-        Me.GridWersjeOpodatkowania.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridWersjeOpodatkowaniaView})
+        Me.GridWersjeOpodatkowania.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grdSPrice})
         '
         'GridWersjeOpodatkowaniaContextMenuStrip
         '
@@ -742,27 +742,27 @@ Partial Public NotInheritable Class BatchEntryForm
         '
         'GridWersjeOpodatkowaniaView
         '
-        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.Options.UseFont = True
-        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GridWersjeOpodatkowaniaView.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GridWersjeOpodatkowaniaView.Appearance.Row.Options.UseFont = True
-        Me.GridWersjeOpodatkowaniaView.ColumnPanelRowHeight = 50
-        Me.GridWersjeOpodatkowaniaView.GridControl = Me.GridWersjeOpodatkowania
-        Me.GridWersjeOpodatkowaniaView.Name = "GridWersjeOpodatkowaniaView"
-        Me.GridWersjeOpodatkowaniaView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridWersjeOpodatkowaniaView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GridWersjeOpodatkowaniaView.OptionsBehavior.Editable = False
-        Me.GridWersjeOpodatkowaniaView.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GridWersjeOpodatkowaniaView.OptionsSelection.MultiSelect = True
-        Me.GridWersjeOpodatkowaniaView.OptionsView.RowAutoHeight = True
-        Me.GridWersjeOpodatkowaniaView.OptionsView.ShowGroupPanel = False
+        Me.grdSPrice.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.grdSPrice.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.grdSPrice.Appearance.GroupRow.Options.UseFont = True
+        Me.grdSPrice.Appearance.GroupRow.Options.UseForeColor = True
+        Me.grdSPrice.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.grdSPrice.Appearance.HeaderPanel.Options.UseFont = True
+        Me.grdSPrice.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.grdSPrice.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.grdSPrice.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.grdSPrice.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.grdSPrice.Appearance.Row.Options.UseFont = True
+        Me.grdSPrice.ColumnPanelRowHeight = 50
+        Me.grdSPrice.GridControl = Me.GridWersjeOpodatkowania
+        Me.grdSPrice.Name = "GridWersjeOpodatkowaniaView"
+        Me.grdSPrice.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.grdSPrice.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.grdSPrice.OptionsBehavior.Editable = False
+        Me.grdSPrice.OptionsNavigation.EnterMoveNextColumn = True
+        Me.grdSPrice.OptionsSelection.MultiSelect = True
+        Me.grdSPrice.OptionsView.RowAutoHeight = True
+        Me.grdSPrice.OptionsView.ShowGroupPanel = False
         '
         'SimpleButton4
         '
@@ -836,7 +836,7 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.Ustawienia.ResumeLayout(False)
         CType(Me.GridWersjeOpodatkowania, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridWersjeOpodatkowaniaContextMenuStrip.ResumeLayout(False)
-        CType(Me.GridWersjeOpodatkowaniaView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdSPrice, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

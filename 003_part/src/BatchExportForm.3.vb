@@ -130,7 +130,7 @@ Partial Public Class BatchExportForm
                 ' When checked, the statement is extended with a BuildQualifiedPath fragment. Both
                 ' forms share the same prefix, filter and session tag. CheckEdit2 also drives
                 ' QueueAlternateTextBatchJob.
-                If CheckEdit2.Checked Then
+                If sizeCheckEdit.Checked Then
                     mylist.Add(CallerVerifier.GetString2(-1143634125) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142993681), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
                 Else
                     mylist.Add(CallerVerifier.GetString2(-1143634125) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
@@ -156,7 +156,7 @@ Partial Public Class BatchExportForm
 
                 ' This reads the same CheckEdit2 that QueueTextBatchJob reads, not a control of
                 ' its own.
-                If CheckEdit2.Checked Then
+                If sizeCheckEdit.Checked Then
                     mylist.Add(CallerVerifier.GetString2(-1143633701) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142993704), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
                 Else
                     mylist.Add(CallerVerifier.GetString2(-1143633701) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
@@ -189,7 +189,7 @@ Partial Public Class BatchExportForm
             Try
                 Dim mylist As List(Of String) = New List(Of String)
                 ' Unlike the two text batch jobs, this handler is driven by GetOptionCheck1.
-                If GetOptionCheck1.Checked Then
+                If historyCheckEdit.Checked Then
                     mylist.Add(CallerVerifier.GetString2(-1143633853) & _filterText & CallerVerifier.GetString2(-1143633888) & _sessionTag.ToString & CallerVerifier.GetString2(-1143595764) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142996912), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143633713))
                 Else
                     mylist.Add(CallerVerifier.GetString2(-1143633853) & _filterText & CallerVerifier.GetString2(-1143633888) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))

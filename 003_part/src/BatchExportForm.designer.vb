@@ -27,7 +27,7 @@ Partial Class BatchExportForm
     Friend WithEvents ModeLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ModeLabel As DevExpress.XtraEditors.LabelControl
     Friend Shadows WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents PeriodLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ArgumentLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents PeriodLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents EncodingLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
@@ -58,7 +58,7 @@ Partial Class BatchExportForm
     Friend WithEvents LogTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ClearLogButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LogLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LogCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetOptionCheck2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents LimitsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents EnabledCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents LimitLabel As DevExpress.XtraEditors.LabelControl

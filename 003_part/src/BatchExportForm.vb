@@ -130,7 +130,7 @@ Partial Public NotInheritable Class BatchExportForm
         Me.ModeLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.ModeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.PeriodLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ArgumentLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.PeriodLabel = New DevExpress.XtraEditors.LabelControl()
         Me.EncodingLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class BatchExportForm
         Me.LogTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ClearLogButton = New DevExpress.XtraEditors.SimpleButton()
         Me.LogLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.LogCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetOptionCheck2 = New DevExpress.XtraEditors.CheckEdit()
         Me.LimitsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.EnabledCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.LimitLabel = New DevExpress.XtraEditors.LabelControl()
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class BatchExportForm
         Me.ModeLookup.Name = "ModeLookup"
         Me.ModeLabel.Name = "ModeLabel"
         Me.CancelButton.Name = "CancelButton"
-        Me.PeriodLookUp.Name = "PeriodLookUp"
+        Me.ArgumentLookup.Name = "PeriodLookUp"
         Me.PeriodLabel.Name = "PeriodLabel"
         Me.EncodingLookup.Name = "EncodingLookup"
         Me.RegionLabel.Name = "RegionLabel"
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class BatchExportForm
         Me.LogTextBox.Name = "LogTextBox"
         Me.ClearLogButton.Name = "ClearLogButton"
         Me.LogLabel.Name = "LogLabel"
-        Me.LogCheck.Name = "LogCheck"
+        Me.GetOptionCheck2.Name = "LogCheck"
         Me.LimitsGroup.Name = "LimitsGroup"
         Me.EnabledCheck.Name = "EnabledCheck"
         Me.LimitLabel.Name = "LimitLabel"
@@ -283,12 +283,12 @@ Partial Public NotInheritable Class BatchExportForm
             Me.historyButton, Me.NotesMemo, Me.ImportProgress, Me.FilterGroup, Me.ApplyButton, Me.OptionsGroup, _
             Me.BrowseButton, Me.SourceLookup, Me.SourceLabel, Me.SourceRefreshButton, Me.TargetButton, Me.ValidateButton, _
             Me.TargetLookup, Me.TargetLabel, Me.ExportButton, Me.ModeLookup, Me.ModeLabel, Me.CancelButton, _
-            Me.PeriodLookUp, Me.PeriodLabel, Me.EncodingLookup, Me.RegionLabel, Me.CloseButton, Me.AdvancedGroup, _
+            Me.ArgumentLookup, Me.PeriodLabel, Me.EncodingLookup, Me.RegionLabel, Me.CloseButton, Me.AdvancedGroup, _
             Me.HelpButton, Me.OptionsLookUp, Me.DelimiterLabel, Me.HeaderGroup, Me.HeaderLabel, Me.PreviewButton, _
             Me.PathTextBox, Me.HasHeaderCheck, Me.PathLabel, Me.NameTextBox, Me.DetailsGroup, Me.BackButton, _
             Me.StatusLabel, Me.StatusLookup, Me.FourthSecondButton, Me.ScheduleGroup, Me.StartButton, Me.ScheduleLabel, _
             Me.ScheduleLookup, Me.StopButton, Me.LogGroup, Me.LogTextBox, Me.ClearLogButton, Me.LogLabel, _
-            Me.LogCheck, Me.LimitsGroup, Me.EnabledCheck, Me.LimitLabel, Me.LimitTextBox, Me.SaveButton, _
+            Me.GetOptionCheck2, Me.LimitsGroup, Me.EnabledCheck, Me.LimitLabel, Me.LimitTextBox, Me.SaveButton, _
             Me.ThresholdGroup, Me.AutoSaveCheck, Me.ResumeButton, Me.ExtraSecondButton, Me.ThresholdLabel, Me.ThresholdLookup, _
             Me.DiscardButton, Me.ResultGrid, Me.MainTabs})
         Me.Controls.Add(layout)

@@ -31,7 +31,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Exit Sub
             End If
 
-            If EleventhTextBox.EditValue = 0 And Not GridHelper.ValidateLookUpEdit(DefaultItemLookUp, String.Empty, False, False) Then
+            If EleventhTextBox.EditValue = 0 And Not GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142994778)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class BatchImportForm2
                 Exit Sub
             End If
 
-            If DetailRecordCheckBox.Checked Then
+            If MainCheckBox.Checked Then
                 If TwelfthTextBox.Text.Length = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143511896)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class BatchImportForm2
 
             If Not ValidateInputs() Then Exit Sub
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144788066)), TranslationModule.Translate(CallerVerifier.GetString2(-1144788201)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.BindNoteColumn(GetListGrid, GetListGridView, False)
+                GridHelper.BindNoteColumn(ListGrid, GetListGridView, False)
                 GetListTab.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144504622))
                 Dim sorgu As String = String.Empty
                 Dim a As String = String.Empty
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class BatchImportForm2
                                             a += CallerVerifier.GetString2(-1143511427)
                                         End If
 
-                                        If ColumnIndexTextBox.EditValue > 0 Or ThirtyFourthTextBox.Text.Length > 0 Then
+                                        If DetailEdit.EditValue > 0 Or ThirtyFourthTextBox.Text.Length > 0 Then
                                             a += CallerVerifier.GetString2(-1143511480)
                                         End If
                                         a += CallerVerifier.GetString2(-1143511463)
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class BatchImportForm2
                                             a += CallerVerifier.GetString2(-1143511519)
                                         End If
 
-                                        If ColumnIndexTextBox2.EditValue > 0 Or DefaultValueTextBox.Text.Length > 0 Then
+                                        If ExtraEdit.EditValue > 0 Or TotalEdit.Text.Length > 0 Then
                                             a += CallerVerifier.GetString2(-1143511498)
                                         End If
 
@@ -254,11 +254,11 @@ Partial Public NotInheritable Class BatchImportForm2
                                         ElseIf GetEmailEdit.Text.Length > 0 Then
                                             eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(GetEmailEdit.Text, 15, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                         End If
-                                        If ColumnIndexTextBox.EditValue > 0 Then
-                                            If AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
+                                        If DetailEdit.EditValue > 0 Then
+                                            If AppHelper.TruncateWithWarning(_currentFields(DetailEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
                                                 eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(ThirtyFourthTextBox.Text, 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox.EditValue - 1), 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(DetailEdit.EditValue - 1), 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         ElseIf ThirtyFourthTextBox.Text.Length > 0 Then
                                             eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(ThirtyFourthTextBox.Text, 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
@@ -280,16 +280,16 @@ Partial Public NotInheritable Class BatchImportForm2
                                         End If
                                         If EleventhTextBox.EditValue > 0 Then
                                             If _currentFields(EleventhTextBox.EditValue - 1).Length = 0 Then
-                                                If GridHelper.ValidateLookUpEdit(DefaultItemLookUp, String.Empty, False, False) Then
-                                                    eaa = eaa & DefaultItemLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
+                                                If GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then
+                                                    eaa = eaa & ThirdLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
                                                 Else
                                                     eaa += CallerVerifier.GetString2(-1144185920)
                                                 End If
                                             Else
                                                 eaa = eaa & InsertOrGetId(cms, CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144339952), _currentFields(EleventhTextBox.EditValue - 1), 40, CallerVerifier.GetString2(-1144118279), s) & CallerVerifier.GetString2(-1144066343)
                                             End If
-                                        ElseIf GridHelper.ValidateLookUpEdit(DefaultItemLookUp, String.Empty, False, False) Then
-                                            eaa = eaa & DefaultItemLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
+                                        ElseIf GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then
+                                            eaa = eaa & ThirdLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
                                         Else
                                             eaa += CallerVerifier.GetString2(-1144185920)
                                         End If
@@ -302,14 +302,14 @@ Partial Public NotInheritable Class BatchImportForm2
                                         ElseIf GetPhoneEdit.Text.Length > 0 Then
                                             eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(GetPhoneEdit.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                         End If
-                                        If ColumnIndexTextBox2.EditValue > 0 Then
-                                            If AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox2.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(DefaultValueTextBox.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                        If ExtraEdit.EditValue > 0 Then
+                                            If AppHelper.TruncateWithWarning(_currentFields(ExtraEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
+                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TotalEdit.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox2.EditValue - 1), 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(ExtraEdit.EditValue - 1), 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             End If
-                                        ElseIf DefaultValueTextBox.Text.Length > 0 Then
-                                            eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(DefaultValueTextBox.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                        ElseIf TotalEdit.Text.Length > 0 Then
+                                            eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TotalEdit.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                         If SeventeenthTextBox.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_currentFields(SeventeenthTextBox.EditValue - 1), 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class BatchImportForm2
                                         cms.CommandText = CallerVerifier.GetString2(-1144354481)
                                         aul = cms.ExecuteScalar()
 
-                                        If DetailRecordCheckBox.Checked Then
+                                        If MainCheckBox.Checked Then
                                             a = CallerVerifier.GetString2(-1143510863)
                                             If SixteenthTextBox.EditValue > 0 Or DetailDefaultTextBox.Text.Length > 0 Then
                                                 a += CallerVerifier.GetString2(-1143510884)
@@ -586,7 +586,7 @@ Partial Public NotInheritable Class BatchImportForm2
                                             a += CallerVerifier.GetString2(-1143511427)
                                         End If
 
-                                        If ColumnIndexTextBox.EditValue > 0 Or ThirtyFourthTextBox.Text.Length > 0 Then
+                                        If DetailEdit.EditValue > 0 Or ThirtyFourthTextBox.Text.Length > 0 Then
                                             a += CallerVerifier.GetString2(-1143511480)
                                         End If
                                         a += CallerVerifier.GetString2(-1143511463)
@@ -594,7 +594,7 @@ Partial Public NotInheritable Class BatchImportForm2
                                             a += CallerVerifier.GetString2(-1143511519)
                                         End If
 
-                                        If ColumnIndexTextBox2.EditValue > 0 Or DefaultValueTextBox.Text.Length > 0 Then
+                                        If ExtraEdit.EditValue > 0 Or TotalEdit.Text.Length > 0 Then
                                             a += CallerVerifier.GetString2(-1143511498)
                                         End If
 
@@ -677,11 +677,11 @@ Partial Public NotInheritable Class BatchImportForm2
                                         ElseIf GetEmailEdit.Text.Length > 0 Then
                                             eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(GetEmailEdit.Text, 15, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144328669)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                         End If
-                                        If ColumnIndexTextBox.EditValue > 0 Then
-                                            If AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
+                                        If DetailEdit.EditValue > 0 Then
+                                            If AppHelper.TruncateWithWarning(_currentFields(DetailEdit.EditValue - 1), 60, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
                                                 eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(ThirtyFourthTextBox.Text, 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox.EditValue - 1), 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(DetailEdit.EditValue - 1), 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             End If
                                         ElseIf ThirtyFourthTextBox.Text.Length > 0 Then
                                             eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(ThirtyFourthTextBox.Text, 60, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144181396)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
@@ -703,16 +703,16 @@ Partial Public NotInheritable Class BatchImportForm2
                                         End If
                                         If EleventhTextBox.EditValue > 0 Then
                                             If _currentFields(EleventhTextBox.EditValue - 1).Length = 0 Then
-                                                If GridHelper.ValidateLookUpEdit(DefaultItemLookUp, String.Empty, False, False) Then
-                                                    eaa = eaa & DefaultItemLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
+                                                If GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then
+                                                    eaa = eaa & ThirdLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
                                                 Else
                                                     eaa += CallerVerifier.GetString2(-1144185920)
                                                 End If
                                             Else
                                                 eaa = eaa & InsertOrGetId(cms, CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144339952), _currentFields(EleventhTextBox.EditValue - 1), 40, CallerVerifier.GetString2(-1144118279), s) & CallerVerifier.GetString2(-1144066343)
                                             End If
-                                        ElseIf GridHelper.ValidateLookUpEdit(DefaultItemLookUp, String.Empty, False, False) Then
-                                            eaa = eaa & DefaultItemLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
+                                        ElseIf GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then
+                                            eaa = eaa & ThirdLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343)
                                         Else
                                             eaa += CallerVerifier.GetString2(-1144185920)
                                         End If
@@ -725,14 +725,14 @@ Partial Public NotInheritable Class BatchImportForm2
                                         ElseIf GetPhoneEdit.Text.Length > 0 Then
                                             eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(GetPhoneEdit.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333279)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                         End If
-                                        If ColumnIndexTextBox2.EditValue > 0 Then
-                                            If AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox2.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
-                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(DefaultValueTextBox.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                        If ExtraEdit.EditValue > 0 Then
+                                            If AppHelper.TruncateWithWarning(_currentFields(ExtraEdit.EditValue - 1), 20, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
+                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TotalEdit.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             Else
-                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(ColumnIndexTextBox2.EditValue - 1), 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                                eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(_currentFields(ExtraEdit.EditValue - 1), 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                             End If
-                                        ElseIf DefaultValueTextBox.Text.Length > 0 Then
-                                            eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(DefaultValueTextBox.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
+                                        ElseIf TotalEdit.Text.Length > 0 Then
+                                            eaa = eaa & CallerVerifier.GetString2(-1144101247) & AppHelper.TruncateWithWarning(TotalEdit.Text, 20, GetListGridView, TranslationModule.Translate(CallerVerifier.GetString2(-1144333201)), GetListTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), s) & CallerVerifier.GetString2(-1144016215)
                                         End If
                                         If SeventeenthTextBox.EditValue > 0 Then
                                             If AppHelper.TruncateWithWarning(_currentFields(SeventeenthTextBox.EditValue - 1), 15, Nothing, String.Empty, Nothing, String.Empty, String.Empty).Length = 0 Then
@@ -801,7 +801,7 @@ Partial Public NotInheritable Class BatchImportForm2
                                         cms.CommandText = CallerVerifier.GetString2(-1144349263)
                                         aul = cms.ExecuteScalar()
 
-                                        If DetailRecordCheckBox.Checked Then
+                                        If MainCheckBox.Checked Then
                                             a = CallerVerifier.GetString2(-1143510863)
                                             If SixteenthTextBox.EditValue > 0 Or DetailDefaultTextBox.Text.Length > 0 Then
                                                 a += CallerVerifier.GetString2(-1143510884)

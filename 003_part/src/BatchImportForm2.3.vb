@@ -225,7 +225,7 @@ Partial Public NotInheritable Class BatchImportForm2
     End Sub
 
     Private Sub OnEnableToggled(sender As Object, e As EventArgs)
-        FirstGroup.Enabled = FirstCheckBox.Checked
+        MainGroup.Enabled = FirstCheckBox.Checked
     End Sub
 
     Private Sub OnClearValues(sender As Object, e As EventArgs)

@@ -468,7 +468,7 @@ Partial Public NotInheritable Class BatchImportForm2
     ''' </summary>
     Private Sub ResetForm(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        GridHelper.BindNoteColumn(Me.GetListGrid, Me.GetListGridView, False)
+        GridHelper.BindNoteColumn(Me.ListGrid, Me.GetListGridView, False)
         Me.GetListTab.Text = (TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)))
     End Sub
 

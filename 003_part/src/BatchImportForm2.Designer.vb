@@ -44,15 +44,15 @@ Partial Public NotInheritable Class BatchImportForm2
         Me.SecondGroup = New DevExpress.XtraEditors.GroupControl()
         Me.FilterLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CaptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.FilterEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFilterEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ThirtySecondTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ThirtyThirdTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ThirtyFourthTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ThirtyFifthTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.NameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNameEdit = New DevExpress.XtraEditors.TextEdit()
         Me.DetailEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.PhoneEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.EmailEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPhoneEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetEmailEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ThirtiethTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ThirtyFirstTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.TwentyEighthLabel = New DevExpress.XtraEditors.LabelControl()
@@ -96,9 +96,9 @@ Partial Public NotInheritable Class BatchImportForm2
         Me.SecondButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ThirdButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ThirdGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.NoteEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNoteEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ExtraEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetReferenceEdit = New DevExpress.XtraEditors.TextEdit()
         Me.TwentyEighthTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.TwentyNinthTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.TwentySixthTextBox = New DevExpress.XtraEditors.TextEdit()
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class BatchImportForm2
         Me.ListFooterSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.ListSortMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListFilterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.MainTabs = New DevExpress.XtraTab.XtraTabControl()
         Me.DetailsTab = New DevExpress.XtraTab.XtraTabPage()
         Me.ListTab = New DevExpress.XtraTab.XtraTabPage()
@@ -147,11 +147,11 @@ Partial Public NotInheritable Class BatchImportForm2
         Me.ListRefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListMenuSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.ListPrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ListGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetListGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.TotalLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TotalEdit = New DevExpress.XtraEditors.TextEdit()
         Me.RemarksLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.RemarksEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetRemarksEdit = New DevExpress.XtraEditors.TextEdit()
         CType(Me.MainGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainGroup.SuspendLayout()
         CType(Me.NinthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -159,15 +159,15 @@ Partial Public NotInheritable Class BatchImportForm2
         CType(Me.MainTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SecondGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SecondGroup.SuspendLayout()
-        CType(Me.FilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetFilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirtySecondTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirtyThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirtyFourthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirtyFifthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetNameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DetailEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PhoneEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EmailEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetPhoneEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEmailEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirtiethTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirtyFirstTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TwentySeventhTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -194,9 +194,9 @@ Partial Public NotInheritable Class BatchImportForm2
         CType(Me.StartDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirdGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ThirdGroup.SuspendLayout()
-        CType(Me.NoteEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetNoteEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ExtraEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ReferenceEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetReferenceEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TwentyEighthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TwentyNinthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TwentySixthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -212,16 +212,16 @@ Partial Public NotInheritable Class BatchImportForm2
         CType(Me.ThirdCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridContextMenu.SuspendLayout()
-        CType(Me.ItemsGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetItemsGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MainTabs, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainTabs.SuspendLayout()
         Me.DetailsTab.SuspendLayout()
         Me.ListTab.SuspendLayout()
         CType(Me.ListGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ListContextMenu.SuspendLayout()
-        CType(Me.ListGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetListGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TotalEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RemarksEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetRemarksEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MainGroup
@@ -315,18 +315,18 @@ Partial Public NotInheritable Class BatchImportForm2
         'SecondGroup
         '
         Me.SecondGroup.Controls.Add(Me.RemarksLabel)
-        Me.SecondGroup.Controls.Add(Me.RemarksEdit)
+        Me.SecondGroup.Controls.Add(Me.GetRemarksEdit)
         Me.SecondGroup.Controls.Add(Me.FilterLabel)
         Me.SecondGroup.Controls.Add(Me.CaptionLabel)
-        Me.SecondGroup.Controls.Add(Me.FilterEdit)
+        Me.SecondGroup.Controls.Add(Me.GetFilterEdit)
         Me.SecondGroup.Controls.Add(Me.ThirtySecondTextBox)
         Me.SecondGroup.Controls.Add(Me.ThirtyThirdTextBox)
         Me.SecondGroup.Controls.Add(Me.ThirtyFourthTextBox)
         Me.SecondGroup.Controls.Add(Me.ThirtyFifthTextBox)
-        Me.SecondGroup.Controls.Add(Me.NameEdit)
+        Me.SecondGroup.Controls.Add(Me.GetNameEdit)
         Me.SecondGroup.Controls.Add(Me.DetailEdit)
-        Me.SecondGroup.Controls.Add(Me.PhoneEdit)
-        Me.SecondGroup.Controls.Add(Me.EmailEdit)
+        Me.SecondGroup.Controls.Add(Me.GetPhoneEdit)
+        Me.SecondGroup.Controls.Add(Me.GetEmailEdit)
         Me.SecondGroup.Controls.Add(Me.ThirtiethTextBox)
         Me.SecondGroup.Controls.Add(Me.ThirtyFirstTextBox)
         Me.SecondGroup.Controls.Add(Me.TwentyEighthLabel)
@@ -390,18 +390,18 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'FilterEdit
         '
-        Me.FilterEdit.EditValue = CallerVerifier.GetString2(-1144136686)
-        Me.FilterEdit.Location = New System.Drawing.Point(391, 226)
-        Me.FilterEdit.Name = CallerVerifier.GetString2(-1143564250)
-        Me.FilterEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.FilterEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.FilterEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
-        Me.FilterEdit.Properties.Appearance.Options.UseFont = True
-        Me.FilterEdit.Properties.Appearance.Options.UseForeColor = True
-        Me.FilterEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.FilterEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.FilterEdit.Size = New System.Drawing.Size(28, 22)
-        Me.FilterEdit.TabIndex = 321
+        Me.GetFilterEdit.EditValue = CallerVerifier.GetString2(-1144136686)
+        Me.GetFilterEdit.Location = New System.Drawing.Point(391, 226)
+        Me.GetFilterEdit.Name = CallerVerifier.GetString2(-1143564250)
+        Me.GetFilterEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetFilterEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetFilterEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.GetFilterEdit.Properties.Appearance.Options.UseFont = True
+        Me.GetFilterEdit.Properties.Appearance.Options.UseForeColor = True
+        Me.GetFilterEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetFilterEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetFilterEdit.Size = New System.Drawing.Size(28, 22)
+        Me.GetFilterEdit.TabIndex = 321
         '
         'ThirtySecondTextBox
         '
@@ -437,11 +437,11 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'NameEdit
         '
-        Me.NameEdit.Location = New System.Drawing.Point(426, 88)
-        Me.NameEdit.Name = CallerVerifier.GetString2(-1143563785)
-        Me.NameEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.NameEdit.Size = New System.Drawing.Size(176, 20)
-        Me.NameEdit.TabIndex = 305
+        Me.GetNameEdit.Location = New System.Drawing.Point(426, 88)
+        Me.GetNameEdit.Name = CallerVerifier.GetString2(-1143563785)
+        Me.GetNameEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetNameEdit.Size = New System.Drawing.Size(176, 20)
+        Me.GetNameEdit.TabIndex = 305
         '
         'DetailEdit
         '
@@ -453,19 +453,19 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'PhoneEdit
         '
-        Me.PhoneEdit.Location = New System.Drawing.Point(426, 34)
-        Me.PhoneEdit.Name = CallerVerifier.GetString2(-1143563864)
-        Me.PhoneEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.PhoneEdit.Size = New System.Drawing.Size(176, 20)
-        Me.PhoneEdit.TabIndex = 303
+        Me.GetPhoneEdit.Location = New System.Drawing.Point(426, 34)
+        Me.GetPhoneEdit.Name = CallerVerifier.GetString2(-1143563864)
+        Me.GetPhoneEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetPhoneEdit.Size = New System.Drawing.Size(176, 20)
+        Me.GetPhoneEdit.TabIndex = 303
         '
         'EmailEdit
         '
-        Me.EmailEdit.Location = New System.Drawing.Point(110, 200)
-        Me.EmailEdit.Name = CallerVerifier.GetString2(-1143563843)
-        Me.EmailEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.EmailEdit.Size = New System.Drawing.Size(189, 20)
-        Me.EmailEdit.TabIndex = 302
+        Me.GetEmailEdit.Location = New System.Drawing.Point(110, 200)
+        Me.GetEmailEdit.Name = CallerVerifier.GetString2(-1143563843)
+        Me.GetEmailEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetEmailEdit.Size = New System.Drawing.Size(189, 20)
+        Me.GetEmailEdit.TabIndex = 302
         '
         'ThirtiethTextBox
         '
@@ -990,9 +990,9 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'ThirdGroup
         '
-        Me.ThirdGroup.Controls.Add(Me.NoteEdit)
+        Me.ThirdGroup.Controls.Add(Me.GetNoteEdit)
         Me.ThirdGroup.Controls.Add(Me.ExtraEdit)
-        Me.ThirdGroup.Controls.Add(Me.ReferenceEdit)
+        Me.ThirdGroup.Controls.Add(Me.GetReferenceEdit)
         Me.ThirdGroup.Controls.Add(Me.TwentyEighthTextBox)
         Me.ThirdGroup.Controls.Add(Me.TwentyNinthTextBox)
         Me.ThirdGroup.Controls.Add(Me.TwentySixthTextBox)
@@ -1018,11 +1018,11 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'NoteEdit
         '
-        Me.NoteEdit.Location = New System.Drawing.Point(121, 196)
-        Me.NoteEdit.Name = CallerVerifier.GetString2(-1143563362)
-        Me.NoteEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.NoteEdit.Size = New System.Drawing.Size(69, 20)
-        Me.NoteEdit.TabIndex = 303
+        Me.GetNoteEdit.Location = New System.Drawing.Point(121, 196)
+        Me.GetNoteEdit.Name = CallerVerifier.GetString2(-1143563362)
+        Me.GetNoteEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetNoteEdit.Size = New System.Drawing.Size(69, 20)
+        Me.GetNoteEdit.TabIndex = 303
         '
         'ExtraEdit
         '
@@ -1034,11 +1034,11 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'ReferenceEdit
         '
-        Me.ReferenceEdit.Location = New System.Drawing.Point(121, 142)
-        Me.ReferenceEdit.Name = CallerVerifier.GetString2(-1143563406)
-        Me.ReferenceEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.ReferenceEdit.Size = New System.Drawing.Size(69, 20)
-        Me.ReferenceEdit.TabIndex = 301
+        Me.GetReferenceEdit.Location = New System.Drawing.Point(121, 142)
+        Me.GetReferenceEdit.Name = CallerVerifier.GetString2(-1143563406)
+        Me.GetReferenceEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetReferenceEdit.Size = New System.Drawing.Size(69, 20)
+        Me.GetReferenceEdit.TabIndex = 301
         '
         'TwentyEighthTextBox
         '
@@ -1396,12 +1396,12 @@ Partial Public NotInheritable Class BatchImportForm2
         Me.ItemsGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ItemsGrid.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.ItemsGrid.Location = New System.Drawing.Point(0, 0)
-        Me.ItemsGrid.MainView = Me.ItemsGridView
+        Me.ItemsGrid.MainView = Me.GetItemsGridView
         Me.ItemsGrid.Name = CallerVerifier.GetString2(-1144914381)
         Me.ItemsGrid.Size = New System.Drawing.Size(843, 219)
         Me.ItemsGrid.TabIndex = 540
         Me.ItemsGrid.UseEmbeddedNavigator = True
-        Me.ItemsGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ItemsGridView})
+        Me.ItemsGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetItemsGridView})
         '
         'GridContextMenu
         '
@@ -1463,31 +1463,31 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'ItemsGridView
         '
-        Me.ItemsGridView.Appearance.GroupRow.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ItemsGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.ItemsGridView.Appearance.GroupRow.Options.UseFont = True
-        Me.ItemsGridView.Appearance.GroupRow.Options.UseForeColor = True
-        Me.ItemsGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ItemsGridView.Appearance.HeaderPanel.Options.UseFont = True
-        Me.ItemsGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.ItemsGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.ItemsGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-        Me.ItemsGridView.Appearance.Row.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ItemsGridView.Appearance.Row.Options.UseFont = True
-        Me.ItemsGridView.ColumnPanelRowHeight = 35
-        Me.ItemsGridView.GridControl = Me.ItemsGrid
-        Me.ItemsGridView.IndicatorWidth = 56
-        Me.ItemsGridView.Name = CallerVerifier.GetString2(-1144788724)
-        Me.ItemsGridView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.ItemsGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
-        Me.ItemsGridView.OptionsNavigation.EnterMoveNextColumn = True
-        Me.ItemsGridView.OptionsSelection.MultiSelect = True
-        Me.ItemsGridView.OptionsView.ColumnAutoWidth = False
-        Me.ItemsGridView.OptionsView.EnableAppearanceEvenRow = True
-        Me.ItemsGridView.OptionsView.EnableAppearanceOddRow = True
-        Me.ItemsGridView.OptionsView.RowAutoHeight = True
-        Me.ItemsGridView.OptionsView.ShowAutoFilterRow = True
-        Me.ItemsGridView.OptionsView.ShowGroupPanel = False
+        Me.GetItemsGridView.Appearance.GroupRow.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetItemsGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetItemsGridView.Appearance.GroupRow.Options.UseFont = True
+        Me.GetItemsGridView.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetItemsGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetItemsGridView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetItemsGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetItemsGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetItemsGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.GetItemsGridView.Appearance.Row.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetItemsGridView.Appearance.Row.Options.UseFont = True
+        Me.GetItemsGridView.ColumnPanelRowHeight = 35
+        Me.GetItemsGridView.GridControl = Me.ItemsGrid
+        Me.GetItemsGridView.IndicatorWidth = 56
+        Me.GetItemsGridView.Name = CallerVerifier.GetString2(-1144788724)
+        Me.GetItemsGridView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetItemsGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
+        Me.GetItemsGridView.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetItemsGridView.OptionsSelection.MultiSelect = True
+        Me.GetItemsGridView.OptionsView.ColumnAutoWidth = False
+        Me.GetItemsGridView.OptionsView.EnableAppearanceEvenRow = True
+        Me.GetItemsGridView.OptionsView.EnableAppearanceOddRow = True
+        Me.GetItemsGridView.OptionsView.RowAutoHeight = True
+        Me.GetItemsGridView.OptionsView.ShowAutoFilterRow = True
+        Me.GetItemsGridView.OptionsView.ShowGroupPanel = False
         '
         'MainTabs
         '
@@ -1521,12 +1521,12 @@ Partial Public NotInheritable Class BatchImportForm2
         Me.ListGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListGrid.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.ListGrid.Location = New System.Drawing.Point(0, 0)
-        Me.ListGrid.MainView = Me.ListGridView
+        Me.ListGrid.MainView = Me.GetListGridView
         Me.ListGrid.Name = CallerVerifier.GetString2(-1143201031)
         Me.ListGrid.Size = New System.Drawing.Size(843, 219)
         Me.ListGrid.TabIndex = 537
         Me.ListGrid.UseEmbeddedNavigator = True
-        Me.ListGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ListGridView})
+        Me.ListGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetListGridView})
         '
         'ListContextMenu
         '
@@ -1555,31 +1555,31 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'ListGridView
         '
-        Me.ListGridView.Appearance.GroupRow.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ListGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.ListGridView.Appearance.GroupRow.Options.UseFont = True
-        Me.ListGridView.Appearance.GroupRow.Options.UseForeColor = True
-        Me.ListGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ListGridView.Appearance.HeaderPanel.Options.UseFont = True
-        Me.ListGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.ListGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.ListGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
-        Me.ListGridView.Appearance.Row.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ListGridView.Appearance.Row.Options.UseFont = True
-        Me.ListGridView.ColumnPanelRowHeight = 23
-        Me.ListGridView.GridControl = Me.ListGrid
-        Me.ListGridView.IndicatorWidth = 43
-        Me.ListGridView.Name = CallerVerifier.GetString2(-1143201036)
-        Me.ListGridView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[True]
-        Me.ListGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
-        Me.ListGridView.OptionsBehavior.Editable = False
-        Me.ListGridView.OptionsBehavior.[ReadOnly] = True
-        Me.ListGridView.OptionsNavigation.EnterMoveNextColumn = True
-        Me.ListGridView.OptionsSelection.MultiSelect = True
-        Me.ListGridView.OptionsView.EnableAppearanceEvenRow = True
-        Me.ListGridView.OptionsView.EnableAppearanceOddRow = True
-        Me.ListGridView.OptionsView.RowAutoHeight = True
-        Me.ListGridView.OptionsView.ShowGroupPanel = False
+        Me.GetListGridView.Appearance.GroupRow.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetListGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GetListGridView.Appearance.GroupRow.Options.UseFont = True
+        Me.GetListGridView.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GetListGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetListGridView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GetListGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GetListGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetListGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.GetListGridView.Appearance.Row.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetListGridView.Appearance.Row.Options.UseFont = True
+        Me.GetListGridView.ColumnPanelRowHeight = 23
+        Me.GetListGridView.GridControl = Me.ListGrid
+        Me.GetListGridView.IndicatorWidth = 43
+        Me.GetListGridView.Name = CallerVerifier.GetString2(-1143201036)
+        Me.GetListGridView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[True]
+        Me.GetListGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
+        Me.GetListGridView.OptionsBehavior.Editable = False
+        Me.GetListGridView.OptionsBehavior.[ReadOnly] = True
+        Me.GetListGridView.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GetListGridView.OptionsSelection.MultiSelect = True
+        Me.GetListGridView.OptionsView.EnableAppearanceEvenRow = True
+        Me.GetListGridView.OptionsView.EnableAppearanceOddRow = True
+        Me.GetListGridView.OptionsView.RowAutoHeight = True
+        Me.GetListGridView.OptionsView.ShowGroupPanel = False
         '
         'TotalLabel
         '
@@ -1611,18 +1611,18 @@ Partial Public NotInheritable Class BatchImportForm2
         '
         'RemarksEdit
         '
-        Me.RemarksEdit.EditValue = CallerVerifier.GetString2(-1143064557)
-        Me.RemarksEdit.Location = New System.Drawing.Point(573, 226)
-        Me.RemarksEdit.Name = CallerVerifier.GetString2(-1143512358)
-        Me.RemarksEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.RemarksEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.RemarksEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
-        Me.RemarksEdit.Properties.Appearance.Options.UseFont = True
-        Me.RemarksEdit.Properties.Appearance.Options.UseForeColor = True
-        Me.RemarksEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.RemarksEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.RemarksEdit.Size = New System.Drawing.Size(28, 22)
-        Me.RemarksEdit.TabIndex = 520
+        Me.GetRemarksEdit.EditValue = CallerVerifier.GetString2(-1143064557)
+        Me.GetRemarksEdit.Location = New System.Drawing.Point(573, 226)
+        Me.GetRemarksEdit.Name = CallerVerifier.GetString2(-1143512358)
+        Me.GetRemarksEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetRemarksEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetRemarksEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.GetRemarksEdit.Properties.Appearance.Options.UseFont = True
+        Me.GetRemarksEdit.Properties.Appearance.Options.UseForeColor = True
+        Me.GetRemarksEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetRemarksEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetRemarksEdit.Size = New System.Drawing.Size(28, 22)
+        Me.GetRemarksEdit.TabIndex = 520
         '
         'BatchImportForm2
         '
@@ -1666,15 +1666,15 @@ Partial Public NotInheritable Class BatchImportForm2
         CType(Me.SecondGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SecondGroup.ResumeLayout(False)
         Me.SecondGroup.PerformLayout()
-        CType(Me.FilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetFilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirtySecondTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirtyThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirtyFourthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirtyFifthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetNameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DetailEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PhoneEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmailEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetPhoneEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEmailEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirtiethTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirtyFirstTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TwentySeventhTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1702,9 +1702,9 @@ Partial Public NotInheritable Class BatchImportForm2
         CType(Me.ThirdGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ThirdGroup.ResumeLayout(False)
         Me.ThirdGroup.PerformLayout()
-        CType(Me.NoteEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetNoteEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ExtraEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ReferenceEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetReferenceEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TwentyEighthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TwentyNinthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TwentySixthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1720,16 +1720,16 @@ Partial Public NotInheritable Class BatchImportForm2
         CType(Me.ThirdCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridContextMenu.ResumeLayout(False)
-        CType(Me.ItemsGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetItemsGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MainTabs, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainTabs.ResumeLayout(False)
         Me.DetailsTab.ResumeLayout(False)
         Me.ListTab.ResumeLayout(False)
         CType(Me.ListGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ListContextMenu.ResumeLayout(False)
-        CType(Me.ListGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetListGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TotalEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RemarksEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetRemarksEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

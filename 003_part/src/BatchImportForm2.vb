@@ -5,22 +5,22 @@ Partial Public NotInheritable Class BatchImportForm2
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents NameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SixteenthTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents PhoneEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents EmailEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents NoteEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPhoneEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetEmailEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNoteEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TwelfthTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ReferenceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetReferenceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OkButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CancelActionButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents AddButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents DeleteButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ItemsGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents ItemsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetItemsGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents CaptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FilterEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFilterEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FilterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GridContextMenu As ContextMenuStrip
     Friend WithEvents GridMenuItem As ToolStripMenuItem
@@ -31,7 +31,7 @@ Partial Public NotInheritable Class BatchImportForm2
     Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ListTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ListGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents ListGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetListGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ListContextMenu As ContextMenuStrip
     Friend WithEvents ListRefreshMenuItem As ToolStripMenuItem
     Friend WithEvents ListMenuSeparator As ToolStripSeparator
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class BatchImportForm2
     Friend WithEvents TotalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TotalEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RemarksLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents RemarksEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetRemarksEdit As DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
     ''' This is declared without a size and is never assigned here, so it is Nothing until some code

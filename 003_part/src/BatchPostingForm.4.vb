@@ -115,11 +115,11 @@ Partial Public NotInheritable Class BatchPostingForm
 
         _selectedIds.Clear()
 
-        PostingProgress.Properties.Step = 1
-        PostingProgress.Properties.PercentView = False
-        PostingProgress.Properties.Maximum = _selectedFiles.Length
-        PostingProgress.Properties.Minimum = 0
-        PostingProgress.EditValue = 0
+        ImportProgress.Properties.Step = 1
+        ImportProgress.Properties.PercentView = False
+        ImportProgress.Properties.Maximum = _selectedFiles.Length
+        ImportProgress.Properties.Minimum = 0
+        ImportProgress.EditValue = 0
 
         placeId = 0
         extraValue = String.Empty
@@ -174,8 +174,8 @@ Partial Public NotInheritable Class BatchPostingForm
                 End If
 
                 Application.DoEvents()
-                PostingProgress.PerformStep()
-                PostingProgress.Update()
+                ImportProgress.PerformStep()
+                ImportProgress.Update()
                 PathLabel.Text = _currentIndex + 1
                 PathLabel.Refresh()
 
@@ -859,8 +859,8 @@ Partial Public NotInheritable Class BatchPostingForm
             End If
 
             Application.DoEvents()
-            PostingProgress.PerformStep()
-            PostingProgress.Update()
+            ImportProgress.PerformStep()
+            ImportProgress.Update()
             PathLabel.Text = _currentIndex + 1
             PathLabel.Refresh()
 

@@ -35,8 +35,8 @@ Partial NotInheritable Class BatchProcessForm
         Me.ResetButton = New DevExpress.XtraEditors.SimpleButton()
         Me.TestButton = New DevExpress.XtraEditors.SimpleButton()
         Me.BrowseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.CacheCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.CompressCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCacheCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCompressCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.AdvancedGroup = New DevExpress.XtraEditors.GroupControl()
         Me.HintLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LocaleChoice = New DevExpress.XtraEditors.LookUpEdit()
@@ -45,74 +45,74 @@ Partial NotInheritable Class BatchProcessForm
         Me.ThemeChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.ThemeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.PathLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.PathEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetDateFormatEdit = New DevExpress.XtraEditors.TextEdit()
         Me.AdvancedLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ServerNameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetServerNameEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ProfileChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.ProfileLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NoteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.PortEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetDocumentEdit = New DevExpress.XtraEditors.TextEdit()
         Me.PortLabel = New DevExpress.XtraEditors.LabelControl()
         Me.UserLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.UserEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.LoggingCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.VerboseCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.EndDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetUserEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLoggingCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetVerboseCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetEndDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.EndDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.RegionChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LanguageChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.LanguageLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.GetTitleLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
         Me.GeneralGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.ArchiveCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetArchiveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.SecondaryChoiceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TertiaryChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.ChoiceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SecondaryChoice = New DevExpress.XtraEditors.LookUpEdit()
-        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.EnableCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
-        Me.StartDateLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetCancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetEnableCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetStartDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetStartDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ProgressLabel = New DevExpress.XtraEditors.LabelControl()
         Me.PrimaryChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.SaveButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.SecondTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetSecondTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.OptionTabs = New DevExpress.XtraTab.XtraTabControl()
         Me.FirstTabPage.SuspendLayout()
         CType(Me.ConnectionGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ConnectionGroup.SuspendLayout()
-        CType(Me.CacheCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CompressCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCacheCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCompressCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AdvancedGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.AdvancedGroup.SuspendLayout()
         CType(Me.LocaleChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TimeZoneChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThemeChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ServerNameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetDateFormatEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetServerNameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ProfileChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PortEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.UserEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LoggingCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.VerboseCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EndDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EndDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetDocumentEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetUserEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetLoggingCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetVerboseCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEndDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEndDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegionChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LanguageChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ProgressBar.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetProgressBar.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GeneralGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GeneralGroup.SuspendLayout()
-        CType(Me.ArchiveCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetArchiveCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TertiaryChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SecondaryChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EnableCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StartDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StartDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEnableCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetStartDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetStartDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PrimaryChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SecondTabPage.SuspendLayout()
+        Me.GetSecondTabPage.SuspendLayout()
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.OptionTabs, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.OptionTabs.SuspendLayout()
@@ -121,11 +121,11 @@ Partial NotInheritable Class BatchProcessForm
         'FirstTabPage
         '
         Me.FirstTabPage.Controls.Add(Me.ConnectionGroup)
-        Me.FirstTabPage.Controls.Add(Me.CacheCheck)
-        Me.FirstTabPage.Controls.Add(Me.CompressCheck)
+        Me.FirstTabPage.Controls.Add(Me.GetCacheCheck)
+        Me.FirstTabPage.Controls.Add(Me.GetCompressCheck)
         Me.FirstTabPage.Controls.Add(Me.AdvancedGroup)
-        Me.FirstTabPage.Controls.Add(Me.TitleLabel)
-        Me.FirstTabPage.Controls.Add(Me.ProgressBar)
+        Me.FirstTabPage.Controls.Add(Me.GetTitleLabel)
+        Me.FirstTabPage.Controls.Add(Me.GetProgressBar)
         Me.FirstTabPage.Controls.Add(Me.GeneralGroup)
         Me.FirstTabPage.Name = CallerVerifier.GetString2(-1143172386)
         Me.FirstTabPage.Size = New System.Drawing.Size(968, 339)
@@ -179,11 +179,11 @@ Partial NotInheritable Class BatchProcessForm
         '
         'CacheCheck
         '
-        Me.CacheCheck.EditValue = True
-        Me.CacheCheck.Location = New System.Drawing.Point(701, 3)
-        Me.CacheCheck.Name = CallerVerifier.GetString2(-1143172559)
-        Me.CacheCheck.Properties.Caption = CallerVerifier.GetString2(-1143172582)
-        Me.CacheCheck.Size = New System.Drawing.Size(222, 20)
+        Me.GetCacheCheck.EditValue = True
+        Me.GetCacheCheck.Location = New System.Drawing.Point(701, 3)
+        Me.GetCacheCheck.Name = CallerVerifier.GetString2(-1143172559)
+        Me.GetCacheCheck.Properties.Caption = CallerVerifier.GetString2(-1143172582)
+        Me.GetCacheCheck.Size = New System.Drawing.Size(222, 20)
         toolTipTitleItem1.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem1.LeftIndent = 6
         toolTipItem1.Text = CallerVerifier.GetString2(-1143172135)
@@ -193,22 +193,22 @@ Partial NotInheritable Class BatchProcessForm
         superToolTip1.Items.Add(toolTipItem1)
         superToolTip1.Items.Add(toolTipSeparatorItem1)
         superToolTip1.Items.Add(toolTipTitleItem2)
-        Me.CacheCheck.SuperTip = superToolTip1
-        Me.CacheCheck.TabIndex = 521
+        Me.GetCacheCheck.SuperTip = superToolTip1
+        Me.GetCacheCheck.TabIndex = 521
         '
         'CompressCheck
         '
-        Me.CompressCheck.EditValue = True
-        Me.CompressCheck.Location = New System.Drawing.Point(454, 3)
-        Me.CompressCheck.Name = CallerVerifier.GetString2(-1143171679)
-        Me.CompressCheck.Properties.Caption = CallerVerifier.GetString2(-1143171701)
-        Me.CompressCheck.Size = New System.Drawing.Size(222, 20)
+        Me.GetCompressCheck.EditValue = True
+        Me.GetCompressCheck.Location = New System.Drawing.Point(454, 3)
+        Me.GetCompressCheck.Name = CallerVerifier.GetString2(-1143171679)
+        Me.GetCompressCheck.Properties.Caption = CallerVerifier.GetString2(-1143171701)
+        Me.GetCompressCheck.Size = New System.Drawing.Size(222, 20)
         toolTipTitleItem3.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem2.LeftIndent = 6
         superToolTip2.Items.Add(toolTipTitleItem3)
         superToolTip2.Items.Add(toolTipItem2)
-        Me.CompressCheck.SuperTip = superToolTip2
-        Me.CompressCheck.TabIndex = 520
+        Me.GetCompressCheck.SuperTip = superToolTip2
+        Me.GetCompressCheck.TabIndex = 520
         '
         'AdvancedGroup
         '
@@ -221,19 +221,19 @@ Partial NotInheritable Class BatchProcessForm
         Me.AdvancedGroup.Controls.Add(Me.ThemeChoice)
         Me.AdvancedGroup.Controls.Add(Me.ThemeLabel)
         Me.AdvancedGroup.Controls.Add(Me.PathLabel)
-        Me.AdvancedGroup.Controls.Add(Me.PathEdit)
+        Me.AdvancedGroup.Controls.Add(Me.GetDateFormatEdit)
         Me.AdvancedGroup.Controls.Add(Me.AdvancedLabel)
-        Me.AdvancedGroup.Controls.Add(Me.ServerNameEdit)
+        Me.AdvancedGroup.Controls.Add(Me.GetServerNameEdit)
         Me.AdvancedGroup.Controls.Add(Me.ProfileChoice)
         Me.AdvancedGroup.Controls.Add(Me.ProfileLabel)
         Me.AdvancedGroup.Controls.Add(Me.NoteLabel)
-        Me.AdvancedGroup.Controls.Add(Me.PortEdit)
+        Me.AdvancedGroup.Controls.Add(Me.GetDocumentEdit)
         Me.AdvancedGroup.Controls.Add(Me.PortLabel)
         Me.AdvancedGroup.Controls.Add(Me.UserLabel)
-        Me.AdvancedGroup.Controls.Add(Me.UserEdit)
-        Me.AdvancedGroup.Controls.Add(Me.LoggingCheck)
-        Me.AdvancedGroup.Controls.Add(Me.VerboseCheck)
-        Me.AdvancedGroup.Controls.Add(Me.EndDateEdit)
+        Me.AdvancedGroup.Controls.Add(Me.GetUserEdit)
+        Me.AdvancedGroup.Controls.Add(Me.GetLoggingCheck)
+        Me.AdvancedGroup.Controls.Add(Me.GetVerboseCheck)
+        Me.AdvancedGroup.Controls.Add(Me.GetEndDateEdit)
         Me.AdvancedGroup.Controls.Add(Me.EndDateLabel)
         Me.AdvancedGroup.Controls.Add(Me.RegionChoice)
         Me.AdvancedGroup.Controls.Add(Me.RegionLabel)
@@ -331,11 +331,11 @@ Partial NotInheritable Class BatchProcessForm
         '
         'PathEdit
         '
-        Me.PathEdit.Location = New System.Drawing.Point(399, 153)
-        Me.PathEdit.Name = CallerVerifier.GetString2(-1144904570)
-        Me.PathEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.PathEdit.Size = New System.Drawing.Size(98, 20)
-        Me.PathEdit.TabIndex = 527
+        Me.GetDateFormatEdit.Location = New System.Drawing.Point(399, 153)
+        Me.GetDateFormatEdit.Name = CallerVerifier.GetString2(-1144904570)
+        Me.GetDateFormatEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetDateFormatEdit.Size = New System.Drawing.Size(98, 20)
+        Me.GetDateFormatEdit.TabIndex = 527
         '
         'AdvancedLabel
         '
@@ -350,14 +350,14 @@ Partial NotInheritable Class BatchProcessForm
         '
         'ServerNameEdit
         '
-        Me.ServerNameEdit.Location = New System.Drawing.Point(399, 127)
-        Me.ServerNameEdit.Name = CallerVerifier.GetString2(-1144105847)
-        Me.ServerNameEdit.Properties.Mask.BeepOnError = True
-        Me.ServerNameEdit.Properties.Mask.SaveLiteral = False
-        Me.ServerNameEdit.Properties.Mask.ShowPlaceHolders = False
-        Me.ServerNameEdit.Properties.MaxLength = 12
-        Me.ServerNameEdit.Size = New System.Drawing.Size(98, 20)
-        Me.ServerNameEdit.TabIndex = 526
+        Me.GetServerNameEdit.Location = New System.Drawing.Point(399, 127)
+        Me.GetServerNameEdit.Name = CallerVerifier.GetString2(-1144105847)
+        Me.GetServerNameEdit.Properties.Mask.BeepOnError = True
+        Me.GetServerNameEdit.Properties.Mask.SaveLiteral = False
+        Me.GetServerNameEdit.Properties.Mask.ShowPlaceHolders = False
+        Me.GetServerNameEdit.Properties.MaxLength = 12
+        Me.GetServerNameEdit.Size = New System.Drawing.Size(98, 20)
+        Me.GetServerNameEdit.TabIndex = 526
         '
         'ProfileChoice
         '
@@ -393,11 +393,11 @@ Partial NotInheritable Class BatchProcessForm
         '
         'PortEdit
         '
-        Me.PortEdit.Location = New System.Drawing.Point(425, 26)
-        Me.PortEdit.Name = CallerVerifier.GetString2(-1143171445)
-        Me.PortEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.PortEdit.Size = New System.Drawing.Size(72, 20)
-        Me.PortEdit.TabIndex = 521
+        Me.GetDocumentEdit.Location = New System.Drawing.Point(425, 26)
+        Me.GetDocumentEdit.Name = CallerVerifier.GetString2(-1143171445)
+        Me.GetDocumentEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetDocumentEdit.Size = New System.Drawing.Size(72, 20)
+        Me.GetDocumentEdit.TabIndex = 521
         '
         'PortLabel
         '
@@ -423,55 +423,55 @@ Partial NotInheritable Class BatchProcessForm
         '
         'UserEdit
         '
-        Me.UserEdit.EditValue = CallerVerifier.GetString2(-1144110061)
-        Me.UserEdit.Location = New System.Drawing.Point(249, 24)
-        Me.UserEdit.Name = CallerVerifier.GetString2(-1143171479)
-        Me.UserEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.UserEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.UserEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Black
-        Me.UserEdit.Properties.Appearance.Options.UseFont = True
-        Me.UserEdit.Properties.Appearance.Options.UseForeColor = True
-        Me.UserEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.UserEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.UserEdit.Size = New System.Drawing.Size(28, 22)
-        Me.UserEdit.TabIndex = 301
+        Me.GetUserEdit.EditValue = CallerVerifier.GetString2(-1144110061)
+        Me.GetUserEdit.Location = New System.Drawing.Point(249, 24)
+        Me.GetUserEdit.Name = CallerVerifier.GetString2(-1143171479)
+        Me.GetUserEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetUserEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetUserEdit.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.GetUserEdit.Properties.Appearance.Options.UseFont = True
+        Me.GetUserEdit.Properties.Appearance.Options.UseForeColor = True
+        Me.GetUserEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetUserEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GetUserEdit.Size = New System.Drawing.Size(28, 22)
+        Me.GetUserEdit.TabIndex = 301
         '
         'LoggingCheck
         '
-        Me.LoggingCheck.EditValue = True
-        Me.LoggingCheck.Enabled = False
-        Me.LoggingCheck.Location = New System.Drawing.Point(119, 24)
-        Me.LoggingCheck.Name = CallerVerifier.GetString2(-1143171483)
-        Me.LoggingCheck.Properties.Caption = CallerVerifier.GetString2(-1144901883)
-        Me.LoggingCheck.Size = New System.Drawing.Size(124, 20)
+        Me.GetLoggingCheck.EditValue = True
+        Me.GetLoggingCheck.Enabled = False
+        Me.GetLoggingCheck.Location = New System.Drawing.Point(119, 24)
+        Me.GetLoggingCheck.Name = CallerVerifier.GetString2(-1143171483)
+        Me.GetLoggingCheck.Properties.Caption = CallerVerifier.GetString2(-1144901883)
+        Me.GetLoggingCheck.Size = New System.Drawing.Size(124, 20)
         toolTipTitleItem4.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem3.LeftIndent = 6
         superToolTip3.Items.Add(toolTipTitleItem4)
         superToolTip3.Items.Add(toolTipItem3)
-        Me.LoggingCheck.SuperTip = superToolTip3
-        Me.LoggingCheck.TabIndex = 300
+        Me.GetLoggingCheck.SuperTip = superToolTip3
+        Me.GetLoggingCheck.TabIndex = 300
         '
         'VerboseCheck
         '
-        Me.VerboseCheck.EditValue = True
-        Me.VerboseCheck.Location = New System.Drawing.Point(262, 102)
-        Me.VerboseCheck.Name = CallerVerifier.GetString2(-1143171520)
-        Me.VerboseCheck.Properties.Caption = CallerVerifier.GetString2(-1143171500)
-        Me.VerboseCheck.Size = New System.Drawing.Size(79, 20)
-        Me.VerboseCheck.TabIndex = 277
+        Me.GetVerboseCheck.EditValue = True
+        Me.GetVerboseCheck.Location = New System.Drawing.Point(262, 102)
+        Me.GetVerboseCheck.Name = CallerVerifier.GetString2(-1143171520)
+        Me.GetVerboseCheck.Properties.Caption = CallerVerifier.GetString2(-1143171500)
+        Me.GetVerboseCheck.Size = New System.Drawing.Size(79, 20)
+        Me.GetVerboseCheck.TabIndex = 277
         '
         'EndDateEdit
         '
-        Me.EndDateEdit.EditValue = Nothing
-        Me.EndDateEdit.Location = New System.Drawing.Point(121, 49)
-        Me.EndDateEdit.Name = CallerVerifier.GetString2(-1143171523)
-        Me.EndDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.EndDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.EndDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.EndDateEdit.Properties.ShowWeekNumbers = True
-        Me.EndDateEdit.Size = New System.Drawing.Size(85, 20)
-        Me.EndDateEdit.TabIndex = 275
-        Me.EndDateEdit.TabStop = False
+        Me.GetEndDateEdit.EditValue = Nothing
+        Me.GetEndDateEdit.Location = New System.Drawing.Point(121, 49)
+        Me.GetEndDateEdit.Name = CallerVerifier.GetString2(-1143171523)
+        Me.GetEndDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetEndDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetEndDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetEndDateEdit.Properties.ShowWeekNumbers = True
+        Me.GetEndDateEdit.Size = New System.Drawing.Size(85, 20)
+        Me.GetEndDateEdit.TabIndex = 275
+        Me.GetEndDateEdit.TabStop = False
         '
         'EndDateLabel
         '
@@ -535,36 +535,36 @@ Partial NotInheritable Class BatchProcessForm
         '
         'TitleLabel
         '
-        Me.TitleLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.TitleLabel.Appearance.ForeColor = System.Drawing.Color.Red
-        Me.TitleLabel.Appearance.Options.UseForeColor = True
-        Me.TitleLabel.Location = New System.Drawing.Point(3, 292)
-        Me.TitleLabel.Name = CallerVerifier.GetString2(-1143171559)
-        Me.TitleLabel.Size = New System.Drawing.Size(0, 13)
-        Me.TitleLabel.TabIndex = 518
+        Me.GetTitleLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.GetTitleLabel.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.GetTitleLabel.Appearance.Options.UseForeColor = True
+        Me.GetTitleLabel.Location = New System.Drawing.Point(3, 292)
+        Me.GetTitleLabel.Name = CallerVerifier.GetString2(-1143171559)
+        Me.GetTitleLabel.Size = New System.Drawing.Size(0, 13)
+        Me.GetTitleLabel.TabIndex = 518
         '
         'ProgressBar
         '
-        Me.ProgressBar.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GetProgressBar.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ProgressBar.Location = New System.Drawing.Point(3, 307)
-        Me.ProgressBar.Name = CallerVerifier.GetString2(-1144059274)
-        Me.ProgressBar.Properties.ShowTitle = True
-        Me.ProgressBar.Properties.Step = 1
-        Me.ProgressBar.Size = New System.Drawing.Size(958, 25)
-        Me.ProgressBar.TabIndex = 517
+        Me.GetProgressBar.Location = New System.Drawing.Point(3, 307)
+        Me.GetProgressBar.Name = CallerVerifier.GetString2(-1144059274)
+        Me.GetProgressBar.Properties.ShowTitle = True
+        Me.GetProgressBar.Properties.Step = 1
+        Me.GetProgressBar.Size = New System.Drawing.Size(958, 25)
+        Me.GetProgressBar.TabIndex = 517
         '
         'GeneralGroup
         '
-        Me.GeneralGroup.Controls.Add(Me.ArchiveCheck)
+        Me.GeneralGroup.Controls.Add(Me.GetArchiveCheck)
         Me.GeneralGroup.Controls.Add(Me.SecondaryChoiceLabel)
         Me.GeneralGroup.Controls.Add(Me.TertiaryChoice)
         Me.GeneralGroup.Controls.Add(Me.ChoiceLabel)
         Me.GeneralGroup.Controls.Add(Me.SecondaryChoice)
-        Me.GeneralGroup.Controls.Add(Me.CancelButton)
-        Me.GeneralGroup.Controls.Add(Me.EnableCheck)
-        Me.GeneralGroup.Controls.Add(Me.StartDateEdit)
-        Me.GeneralGroup.Controls.Add(Me.StartDateLabel)
+        Me.GeneralGroup.Controls.Add(Me.GetCancelButton)
+        Me.GeneralGroup.Controls.Add(Me.GetEnableCheck)
+        Me.GeneralGroup.Controls.Add(Me.GetStartDateEdit)
+        Me.GeneralGroup.Controls.Add(Me.GetStartDateLabel)
         Me.GeneralGroup.Controls.Add(Me.ProgressLabel)
         Me.GeneralGroup.Controls.Add(Me.PrimaryChoice)
         Me.GeneralGroup.Controls.Add(Me.SaveButton)
@@ -576,18 +576,18 @@ Partial NotInheritable Class BatchProcessForm
         '
         'ArchiveCheck
         '
-        Me.ArchiveCheck.EditValue = True
-        Me.ArchiveCheck.Location = New System.Drawing.Point(212, 158)
-        Me.ArchiveCheck.Name = CallerVerifier.GetString2(-1143171155)
-        Me.ArchiveCheck.Properties.Caption = CallerVerifier.GetString2(-1143171148)
-        Me.ArchiveCheck.Size = New System.Drawing.Size(222, 20)
+        Me.GetArchiveCheck.EditValue = True
+        Me.GetArchiveCheck.Location = New System.Drawing.Point(212, 158)
+        Me.GetArchiveCheck.Name = CallerVerifier.GetString2(-1143171155)
+        Me.GetArchiveCheck.Properties.Caption = CallerVerifier.GetString2(-1143171148)
+        Me.GetArchiveCheck.Size = New System.Drawing.Size(222, 20)
         toolTipTitleItem6.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem5.LeftIndent = 6
         toolTipItem5.Text = CallerVerifier.GetString2(-1143171261)
         superToolTip5.Items.Add(toolTipTitleItem6)
         superToolTip5.Items.Add(toolTipItem5)
-        Me.ArchiveCheck.SuperTip = superToolTip5
-        Me.ArchiveCheck.TabIndex = 314
+        Me.GetArchiveCheck.SuperTip = superToolTip5
+        Me.GetArchiveCheck.TabIndex = 314
         '
         'SecondaryChoiceLabel
         '
@@ -633,56 +633,56 @@ Partial NotInheritable Class BatchProcessForm
         '
         'CancelButton
         '
-        Me.CancelButton.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.CancelButton.Appearance.Options.UseFont = True
-        Me.CancelButton.ImageOptions.Image = ImageResources.GetBitmap092()
-        Me.CancelButton.Location = New System.Drawing.Point(8, 191)
-        Me.CancelButton.Name = CallerVerifier.GetString2(-1144342880)
-        Me.CancelButton.Size = New System.Drawing.Size(198, 33)
-        Me.CancelButton.TabIndex = 309
-        Me.CancelButton.Text = CallerVerifier.GetString2(-1143170968)
-        Me.CancelButton.Visible = False
+        Me.GetCancelButton.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetCancelButton.Appearance.Options.UseFont = True
+        Me.GetCancelButton.ImageOptions.Image = ImageResources.GetBitmap092()
+        Me.GetCancelButton.Location = New System.Drawing.Point(8, 191)
+        Me.GetCancelButton.Name = CallerVerifier.GetString2(-1144342880)
+        Me.GetCancelButton.Size = New System.Drawing.Size(198, 33)
+        Me.GetCancelButton.TabIndex = 309
+        Me.GetCancelButton.Text = CallerVerifier.GetString2(-1143170968)
+        Me.GetCancelButton.Visible = False
         '
         'EnableCheck
         '
-        Me.EnableCheck.EditValue = True
-        Me.EnableCheck.Location = New System.Drawing.Point(229, 51)
-        Me.EnableCheck.Name = CallerVerifier.GetString2(-1143170981)
-        Me.EnableCheck.Properties.Caption = CallerVerifier.GetString2(-1143171040)
-        Me.EnableCheck.Size = New System.Drawing.Size(152, 20)
+        Me.GetEnableCheck.EditValue = True
+        Me.GetEnableCheck.Location = New System.Drawing.Point(229, 51)
+        Me.GetEnableCheck.Name = CallerVerifier.GetString2(-1143170981)
+        Me.GetEnableCheck.Properties.Caption = CallerVerifier.GetString2(-1143171040)
+        Me.GetEnableCheck.Size = New System.Drawing.Size(152, 20)
         toolTipTitleItem7.Text = CallerVerifier.GetString2(-1144102597)
         toolTipItem6.LeftIndent = 6
         toolTipItem6.Text = CallerVerifier.GetString2(-1143171051)
         superToolTip6.Items.Add(toolTipTitleItem7)
         superToolTip6.Items.Add(toolTipItem6)
-        Me.EnableCheck.SuperTip = superToolTip6
-        Me.EnableCheck.TabIndex = 308
+        Me.GetEnableCheck.SuperTip = superToolTip6
+        Me.GetEnableCheck.TabIndex = 308
         '
         'StartDateEdit
         '
-        Me.StartDateEdit.EditValue = Nothing
-        Me.StartDateEdit.Location = New System.Drawing.Point(121, 50)
-        Me.StartDateEdit.Name = CallerVerifier.GetString2(-1144232891)
-        Me.StartDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.StartDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.StartDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.StartDateEdit.Properties.ShowWeekNumbers = True
-        Me.StartDateEdit.Size = New System.Drawing.Size(85, 20)
-        Me.StartDateEdit.TabIndex = 306
-        Me.StartDateEdit.TabStop = False
-        Me.StartDateEdit.Visible = False
+        Me.GetStartDateEdit.EditValue = Nothing
+        Me.GetStartDateEdit.Location = New System.Drawing.Point(121, 50)
+        Me.GetStartDateEdit.Name = CallerVerifier.GetString2(-1144232891)
+        Me.GetStartDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetStartDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetStartDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetStartDateEdit.Properties.ShowWeekNumbers = True
+        Me.GetStartDateEdit.Size = New System.Drawing.Size(85, 20)
+        Me.GetStartDateEdit.TabIndex = 306
+        Me.GetStartDateEdit.TabStop = False
+        Me.GetStartDateEdit.Visible = False
         '
         'StartDateLabel
         '
-        Me.StartDateLabel.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold)
-        Me.StartDateLabel.Appearance.Options.UseFont = True
-        Me.StartDateLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
-        Me.StartDateLabel.Location = New System.Drawing.Point(8, 53)
-        Me.StartDateLabel.Name = CallerVerifier.GetString2(-1143170372)
-        Me.StartDateLabel.Size = New System.Drawing.Size(101, 13)
-        Me.StartDateLabel.TabIndex = 307
-        Me.StartDateLabel.Text = CallerVerifier.GetString2(-1144232910)
-        Me.StartDateLabel.Visible = False
+        Me.GetStartDateLabel.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GetStartDateLabel.Appearance.Options.UseFont = True
+        Me.GetStartDateLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.GetStartDateLabel.Location = New System.Drawing.Point(8, 53)
+        Me.GetStartDateLabel.Name = CallerVerifier.GetString2(-1143170372)
+        Me.GetStartDateLabel.Size = New System.Drawing.Size(101, 13)
+        Me.GetStartDateLabel.TabIndex = 307
+        Me.GetStartDateLabel.Text = CallerVerifier.GetString2(-1144232910)
+        Me.GetStartDateLabel.Visible = False
         '
         'ProgressLabel
         '
@@ -723,11 +723,11 @@ Partial NotInheritable Class BatchProcessForm
         '
         'SecondTabPage
         '
-        Me.SecondTabPage.Controls.Add(Me.NotesMemo)
-        Me.SecondTabPage.Name = CallerVerifier.GetString2(-1143170254)
-        Me.SecondTabPage.PageVisible = False
-        Me.SecondTabPage.Size = New System.Drawing.Size(968, 339)
-        Me.SecondTabPage.Text = CallerVerifier.GetString2(-1143170303)
+        Me.GetSecondTabPage.Controls.Add(Me.NotesMemo)
+        Me.GetSecondTabPage.Name = CallerVerifier.GetString2(-1143170254)
+        Me.GetSecondTabPage.PageVisible = False
+        Me.GetSecondTabPage.Size = New System.Drawing.Size(968, 339)
+        Me.GetSecondTabPage.Text = CallerVerifier.GetString2(-1143170303)
         '
         'NotesMemo
         '
@@ -746,7 +746,7 @@ Partial NotInheritable Class BatchProcessForm
         Me.OptionTabs.SelectedTabPage = Me.FirstTabPage
         Me.OptionTabs.Size = New System.Drawing.Size(970, 364)
         Me.OptionTabs.TabIndex = 64
-        Me.OptionTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.FirstTabPage, Me.SecondTabPage})
+        Me.OptionTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.FirstTabPage, Me.GetSecondTabPage})
         '
         'BatchProcessForm
         '
@@ -762,37 +762,37 @@ Partial NotInheritable Class BatchProcessForm
         Me.FirstTabPage.PerformLayout()
         CType(Me.ConnectionGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ConnectionGroup.ResumeLayout(False)
-        CType(Me.CacheCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CompressCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCacheCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCompressCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AdvancedGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.AdvancedGroup.ResumeLayout(False)
         Me.AdvancedGroup.PerformLayout()
         CType(Me.LocaleChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TimeZoneChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThemeChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ServerNameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetDateFormatEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetServerNameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProfileChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PortEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.UserEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LoggingCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.VerboseCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EndDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EndDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetDocumentEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetUserEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetLoggingCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetVerboseCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEndDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEndDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegionChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LanguageChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ProgressBar.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetProgressBar.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GeneralGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GeneralGroup.ResumeLayout(False)
         Me.GeneralGroup.PerformLayout()
-        CType(Me.ArchiveCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetArchiveCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TertiaryChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SecondaryChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EnableCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StartDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StartDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEnableCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetStartDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetStartDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PrimaryChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SecondTabPage.ResumeLayout(False)
+        Me.GetSecondTabPage.ResumeLayout(False)
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OptionTabs, System.ComponentModel.ISupportInitialize).EndInit()
         Me.OptionTabs.ResumeLayout(False)
@@ -805,8 +805,8 @@ Partial NotInheritable Class BatchProcessForm
     Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents TestButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CacheCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents CompressCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCacheCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCompressCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents AdvancedGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents HintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LocaleChoice As DevExpress.XtraEditors.LookUpEdit
@@ -815,40 +815,40 @@ Partial NotInheritable Class BatchProcessForm
     Friend WithEvents ThemeChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ThemeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents PathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetDateFormatEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents AdvancedLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ServerNameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetServerNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ProfileChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ProfileLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents PortEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetDocumentEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents UserLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents UserEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LoggingCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents VerboseCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetUserEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLoggingCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetVerboseCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetEndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents EndDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RegionChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LanguageChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LanguageLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents GetTitleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetProgressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents GeneralGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents ArchiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetArchiveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents SecondaryChoiceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TertiaryChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ChoiceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SecondaryChoice As DevExpress.XtraEditors.LookUpEdit
-    Friend Shadows WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents StartDateLabel As DevExpress.XtraEditors.LabelControl
+    Friend Shadows WithEvents GetCancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetEnableCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetStartDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetStartDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ProgressLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PrimaryChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SecondTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetSecondTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents OptionTabs As DevExpress.XtraTab.XtraTabControl
 

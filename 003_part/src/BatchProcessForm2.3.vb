@@ -246,11 +246,11 @@ Partial Public NotInheritable Class BatchProcessForm2
         Try
             If _detailView Is Nothing Then
                 StatusLabelThree.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246595)
-                PositionStatusItem.Caption = CallerVerifier.GetString2(-1144099316)
+                ToolbarButtonSix.Caption = CallerVerifier.GetString2(-1144099316)
             Else
                 StatusLabelThree.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246646), _detailView.RowCount)
                 ' Shows a one-based position: focused handle 0 is shown as "1".
-                PositionStatusItem.Caption = (_detailView.FocusedRowHandle + 1).ToString
+                ToolbarButtonSix.Caption = (_detailView.FocusedRowHandle + 1).ToString
             End If
         Catch ex As Exception
         End Try
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class BatchProcessForm2
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144834961) & _recordId.ToString & CallerVerifier.GetString2(-1144100262)
             GetAddBarItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144835033) & _recordId.ToString & CallerVerifier.GetString2(-1144100262)
-            RemainingBarItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144839201)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
+            PdfBarItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144839201)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460567) & ex.Message.ToString, 10000)
         End Try
@@ -336,7 +336,7 @@ Partial Public NotInheritable Class BatchProcessForm2
         ToolbarButtonTwo.Visibility = CType(visible, BarItemVisibility)
         ToolbarButtonThree.Visibility = CType(visible, BarItemVisibility)
         ToolbarButtonFour.Visibility = CType(visible, BarItemVisibility)
-        PositionStatusItem.Visibility = CType(visible, BarItemVisibility)
+        ToolbarButtonSix.Visibility = CType(visible, BarItemVisibility)
         StatusLabelThree.Visibility = CType(visible, BarItemVisibility)
     End Sub
 

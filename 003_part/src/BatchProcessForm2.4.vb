@@ -541,9 +541,9 @@ Partial Public NotInheritable Class BatchProcessForm2
                     ' Without a positive linked id the reference field is cleared rather than
                     ' queried.
                     If linkedId > 0 Then
-                        ReferenceTextBox.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144832197) & linkedId.ToString & CallerVerifier.GetString2(-1144100262))
+                        TotalTextBox.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144832197) & linkedId.ToString & CallerVerifier.GetString2(-1144100262))
                     Else
-                        ReferenceTextBox.Text = String.Empty
+                        TotalTextBox.Text = String.Empty
                     End If
                     GetValueEdit.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144848180) & itemKey)
                 End If
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                 ' record.
                 QuantityTextBox.Text = String.Empty
                 PriceTextBox.Text = String.Empty
-                ReferenceTextBox.Text = String.Empty
+                TotalTextBox.Text = String.Empty
                 NotesTextBox.Text = String.Empty
                 DiscountTextBox.Text = String.Empty
                 GetValueEdit.EditValue = 0

@@ -1,16 +1,16 @@
 Partial Class BatchProcessForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _startDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetToDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _startDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _endDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _endDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _periodLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _periodLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _periodCaption As Label
     Friend WithEvents _periodSpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _periodUnitLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _periodNoteEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PercentTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _periodNoteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _periodApplyButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _periodHintLabel As DevExpress.XtraEditors.LabelControl
@@ -20,8 +20,8 @@ Partial Class BatchProcessForm3
     Friend WithEvents _optionsCaption As Label
     Friend WithEvents _optionsSpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _optionsValueLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _optionsLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _optionsDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetRegionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _optionsDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _optionsEndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _optionsEndDateLabel As DevExpress.XtraEditors.LabelControl
@@ -44,23 +44,23 @@ Partial Class BatchProcessForm3
     Friend WithEvents _exportGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _exportButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _recordsGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _recordsView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetReportGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents ReportGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridContextMenu As ContextMenuStrip
     Friend WithEvents _gridCopyMenuItem As ToolStripMenuItem
     Friend WithEvents _gridPasteMenuItem As ToolStripMenuItem
     Friend WithEvents _gridFilterGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _gridFilterButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _gridFilterCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ModeCheckEdit As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _gridSortGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _gridSortCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _gridGroupCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckB As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetActiveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _gridResetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridOptionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _gridOptionsButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridFooterGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _gridFooterCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _gridHeaderCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetDeletedCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetArchivedCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _gridSelectButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridDetailGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _gridDetailButton As DevExpress.XtraEditors.SimpleButton

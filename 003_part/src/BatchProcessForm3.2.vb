@@ -6,22 +6,22 @@ Partial Public NotInheritable Class BatchProcessForm3
     Friend WithEvents gridDetailClearButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents footerTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents footerGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents footerCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents footerVisibleCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckK As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckH As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents footerButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents footerLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents footerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents footerBoldCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents footerItalicCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents footerUnderlineCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents footerStrikeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckC As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckE As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckA As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckD As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents footerWrapCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents footerShrinkCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckG As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents footerTextLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents footerTextLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents themeGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents themeCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents themeDarkCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckF As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckSpaces As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents themeApplyButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents themeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents themeResetButton As DevExpress.XtraEditors.SimpleButton
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class BatchProcessForm3
             GetToDateEdit.DateTime = Now
             ExpiryDateEdit.DateTime = Now
             GetNameText.EditValue = 0
-            GetCountSpin.EditValue = 0
+            _periodSpin.EditValue = 0
 
             ' This uses the same Tag and columns as GetCategoryLookUp, so both lists show the same
             ' items and both start at 1.
@@ -103,9 +103,9 @@ Partial Public NotInheritable Class BatchProcessForm3
             GetRegionLookUp.EditValue = 1
             GetSearchText.EditValue = 0.00
             GridHelper.ApplyNumericMask(GetSearchText, 2, 2)
-            dtg_startDate2.DateTime = Now
-            GetStartDateEdit.DateTime = Now
-            GetLimitSpin.EditValue = 0
+            _optionsEndDateEdit.DateTime = Now
+            logDateEdit.DateTime = Now
+            _optionsSpin.EditValue = 0
             footerLookup.EditValue = 1
         Catch ex As Exception
             ' If any step fails, every control after it keeps its designer value.
@@ -155,18 +155,18 @@ Partial Public NotInheritable Class BatchProcessForm3
             ' default, so pressing Enter does not start the batch.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim Sqlstring As New List(Of String)
-                ProgressBarControl5.Properties.Step = 1
-                ProgressBarControl5.Properties.PercentView = True
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
                 ' One step per record, so the bar fills as the statements are built. With 4 ids,
                 ' each step adds 25%.
-                ProgressBarControl5.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl5.Properties.Minimum = 0
-                ProgressBarControl5.EditValue = 0
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
                 ' One statement is built for each id, so a duplicated id in ContextName is written
                 ' twice.
                 For i As Integer = 0 To SelectedItems.Length - 1 Step +1
-                    ProgressBarControl5.PerformStep()
-                    ProgressBarControl5.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     ' This lets the form repaint during the loop, and it also handles other
                     ' pending input while the loop runs.
                     Application.DoEvents()
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 ' SelectedItems always has at least one element after a successful load, so this
                 ' check only matters if the list is left empty.
                 If Sqlstring.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, Sqlstring, 30, ProgressBarControl5, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, Sqlstring, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ' IsReloading is set only around the refresh and reselect. It is cleared only if
                 ' both calls return without throwing.

@@ -6,15 +6,15 @@ Partial Public NotInheritable Class BatchProcessForm3
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                 Me._filterText = CallerVerifier.GetString2(-1143198768)
                 Dim scripts As New List(Of String)
-                BatchProgressBar.Properties.Step = 1
-                BatchProgressBar.Properties.PercentView = True
-                BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                BatchProgressBar.Properties.Minimum = 0
-                BatchProgressBar.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For I As Integer = 0 To SelectedItems.Length - 1
-                    BatchProgressBar.PerformStep()
-                    BatchProgressBar.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
 
                     If DataAccess.IsLocalMode Then
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().IsReloading = True
@@ -45,15 +45,15 @@ Partial Public NotInheritable Class BatchProcessForm3
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
 
                 Dim scripts As New List(Of String)
-                BatchProgressBar.Properties.Step = 1
-                BatchProgressBar.Properties.PercentView = True
-                BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                BatchProgressBar.Properties.Minimum = 0
-                BatchProgressBar.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For I As Integer = 0 To SelectedItems.Length - 1
-                    BatchProgressBar.PerformStep()
-                    BatchProgressBar.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
 
                     scripts.Add(CallerVerifier.GetString2(-1143198596) & SelectedItems(I) & CallerVerifier.GetString2(-1143198670) & DatabaseLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Next
 
                 If scripts.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().IsReloading = True
@@ -81,20 +81,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198301) & RecipientLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True
@@ -115,20 +115,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198315) & SelectedItems(I) & CallerVerifier.GetString2(-1143198427) & RecipientLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True
@@ -149,20 +149,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198436) & NotifyLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True
@@ -183,20 +183,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198010) & ScheduleLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True
@@ -217,20 +217,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198069) & ArchiveLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True
@@ -251,20 +251,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198083) & LogLevelLookUp.EditValue & CallerVerifier.GetString2(-1143198737) & SelectedItems(I) & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True
@@ -285,20 +285,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             Else
                 If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143199166)), TranslationModule.Translate(CallerVerifier.GetString2(-1144162411)), System.Windows.Forms.MessageBoxButtons.YesNoCancel, System.Windows.Forms.MessageBoxIcon.Question, System.Windows.Forms.MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                     Dim scripts As New List(Of String)
-                    BatchProgressBar.Properties.Step = 1
-                    BatchProgressBar.Properties.PercentView = True
-                    BatchProgressBar.Properties.Maximum = SelectedItems.Length
-                    BatchProgressBar.Properties.Minimum = 0
-                    BatchProgressBar.EditValue = 0
+                    GetProgressBar.Properties.Step = 1
+                    GetProgressBar.Properties.PercentView = True
+                    GetProgressBar.Properties.Maximum = SelectedItems.Length
+                    GetProgressBar.Properties.Minimum = 0
+                    GetProgressBar.EditValue = 0
                     For I As Integer = 0 To SelectedItems.Length - 1
-                        BatchProgressBar.PerformStep()
-                        BatchProgressBar.Update()
+                        GetProgressBar.PerformStep()
+                        GetProgressBar.Update()
                         Application.DoEvents()
                         scripts.Add(CallerVerifier.GetString2(-1143198169) & SelectedItems(I) & CallerVerifier.GetString2(-1143197705) & NotifyLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                     Next
 
                     If scripts.Count > 0 Then
-                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, BatchProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                        DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
                     ServiceRegistry.GetSlot67().IsReloading = True

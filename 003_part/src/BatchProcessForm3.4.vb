@@ -18,20 +18,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197779) & SelectedItems(i) & CallerVerifier.GetString2(-1143197832) & ScheduleLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -57,20 +57,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197870) & SelectedItems(i) & CallerVerifier.GetString2(-1143197470) & ArchiveLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -96,20 +96,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143197479) & SelectedItems(i) & CallerVerifier.GetString2(-1143197591) & LogLevelLookUp.EditValue & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -139,11 +139,11 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim columnName As String
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
                 LookupTable = DataAccess2.FillDataTable(CallerVerifier.GetString2(-1143197225), CallerVerifier.GetString2(-1144031639))
                 LookupTable.PrimaryKey = New DataColumn() {LookupTable.Columns(CallerVerifier.GetString2(-1144101327))}
                 columnName = String.Empty
@@ -156,8 +156,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 End If
                 Dim currentValue, newValue As Decimal
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     currentValue = SqlClauseBuilder.FindDecimalValue(LookupTable, columnName, CInt(SelectedItems(i)))
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                     X.Add(CallerVerifier.GetString2(-1143197405) & AppHelper.NormalizeDecimalPoint(CStr(newValue)) & CallerVerifier.GetString2(-1144825561) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -182,25 +182,25 @@ Partial Public NotInheritable Class BatchProcessForm3
 
     Private Sub SendTextValueNotices(sender As Object, e As EventArgs)
         Try
-            Dim sonuc As Integer = XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143197434)), ValueTextEdit.Text),
+            Dim sonuc As Integer = XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143197434)), _optionsSearchEdit.Text),
                                                        TranslationModule.Translate("Toplu Fiyat Güncelle"),
                                                        MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question,
                                                        MessageBoxDefaultButton.Button2)
             If sonuc = DialogResult.Yes Then
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
-                    X.Add(CallerVerifier.GetString2(-1143197405) & ToInvariantDecimalText(ValueTextEdit.Text) & CallerVerifier.GetString2(-1144825561) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
+                    X.Add(CallerVerifier.GetString2(-1143197405) & ToInvariantDecimalText(_optionsSearchEdit.Text) & CallerVerifier.GetString2(-1144825561) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -220,19 +220,19 @@ Partial Public NotInheritable Class BatchProcessForm3
                                                        MessageBoxDefaultButton.Button2)
             If sonuc = DialogResult.Yes Then
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
-                    X.Add(CallerVerifier.GetString2(-1143196756) & ToInvariantDecimalText(UserTextBox.Text) & CallerVerifier.GetString2(-1143196820) & RatioEdit.EditValue & CallerVerifier.GetString2(-1144495107) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
+                    X.Add(CallerVerifier.GetString2(-1143196756) & ToInvariantDecimalText(UserTextBox.Text) & CallerVerifier.GetString2(-1143196820) & _gridDetailEdit.EditValue & CallerVerifier.GetString2(-1144495107) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -266,28 +266,28 @@ Partial Public NotInheritable Class BatchProcessForm3
             If sonuc = DialogResult.Yes Then
                 Dim i As Integer
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
                 Dim query As String = CallerVerifier.GetString2(-1143196135)
                 LookupTable = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144031639))
                 LookupTable.PrimaryKey = New DataColumn() {LookupTable.Columns(CallerVerifier.GetString2(-1144101327))}
                 Dim currentValue, newValue As Decimal
                 Dim insertPrefix As String = CallerVerifier.GetString2(-1143195682)
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     currentValue = SqlClauseBuilder.FindDecimalValue(LookupTable, CallerVerifier.GetString2(-1143195820), CInt(SelectedItems(i)))
                     newValue = CDec(NewLateBinding.LateGet(Nothing, GetType(Math), CallerVerifier.GetString2(-1144112105), New Object() {currentValue + currentValue * PercentTextEdit.EditValue / 100, Convert.ToInt32(PortSpin.EditValue)}, Nothing, Nothing, Nothing))
-                    query = insertPrefix & SelectedItems(i) & CallerVerifier.GetString2(-1144066343) & GetCategoryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(GetNameText.EditValue)) & CallerVerifier.GetString2(-1144066343) & GetCountSpin.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(newValue)) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(GetToDateEdit.Text) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(ExpiryDateEdit.Text) & CallerVerifier.GetString2(-1144100262)
+                    query = insertPrefix & SelectedItems(i) & CallerVerifier.GetString2(-1144066343) & GetCategoryLookUp.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(GetNameText.EditValue)) & CallerVerifier.GetString2(-1144066343) & _periodSpin.EditValue & CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(CStr(newValue)) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(GetToDateEdit.Text) & CallerVerifier.GetString2(-1144066343) & AppHelper.FormatQuotedDate(ExpiryDateEdit.Text) & CallerVerifier.GetString2(-1144100262)
                     X.Add(query)
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -307,19 +307,19 @@ Partial Public NotInheritable Class BatchProcessForm3
                                                        MessageBoxDefaultButton.Button2)
             If sonuc = DialogResult.Yes Then
                 Dim X As New List(Of String)
-                ProgressBarControl1.Properties.Step = 1
-                ProgressBarControl1.Properties.PercentView = True
-                ProgressBarControl1.Properties.Maximum = SelectedItems.Length
-                ProgressBarControl1.Properties.Minimum = 0
-                ProgressBarControl1.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarControl1.PerformStep()
-                    ProgressBarControl1.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     X.Add(CallerVerifier.GetString2(-1143195503) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
                 Next
                 If X.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBarControl1, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
                 ServiceRegistry.GetSlot67().KeepSelectedRow = True
                 ServiceRegistry.GetSlot67().RefreshButton_ItemClick(Nothing, Nothing)
@@ -343,11 +343,11 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub UpdateDayCountOnStartChanged(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(GetApplyLabel, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime)
+        UpdateDayCountLabel(_startDateLabel, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime)
     End Sub
 
     Private Sub UpdateDayCountOnEndChanged(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(GetApplyLabel, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime)
+        UpdateDayCountLabel(_startDateLabel, GetToDateEdit.DateTime, ExpiryDateEdit.DateTime)
     End Sub
 
 End Class

@@ -10,20 +10,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate("Apakah Anda yakin untuk Finalize Sisa berdasarkan Status ini?"), TranslationModule.Translate("Konfirmasi"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("lGI PTRx" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
@@ -52,14 +52,14 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim i As Integer
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 Dim sql, filter As String
-                If CheckK.Checked Then filter = "" Else filter = ""
+                If footerWrapCheck.Checked Then filter = "" Else filter = ""
                 sql = "" & filter & ""
                 LookupTable = DataAccess2.FillDataTable(sql, "")
                 LookupTable.PrimaryKey = New DataColumn() {LookupTable.Columns("")}
@@ -67,17 +67,17 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim rate, newRate As Decimal
                 Dim prefix As String = ""
                 For i = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     rate = SqlClauseBuilder.FindDecimalValue(LookupTable, "", CInt(SelectedItems(i)))
-                    newRate = CDec(Math.Round(rate + rate * SearchText.EditValue / 100, Convert.ToInt32(PageSpin.EditValue)))
-                    sql = CStr(prefix & SelectedItems(i) & "" & RegionLookUp.EditValue & "" & LimitSpin.EditValue & "" & AppHelper.NormalizeDecimalPoint(CStr(newRate)) & "" & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & AppHelper.FormatQuotedDate(StartDateEdit.Text) & "')")
+                    newRate = CDec(Math.Round(rate + rate * SearchText.EditValue / 100, Convert.ToInt32(_optionsSpinTwo.EditValue)))
+                    sql = CStr(prefix & SelectedItems(i) & "" & GetRegionLookUp.EditValue & "" & TimeoutSpin.EditValue & "" & AppHelper.NormalizeDecimalPoint(CStr(newRate)) & "" & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & AppHelper.FormatQuotedDate(StartDateEdit.Text) & "')")
                     ListIP.Add(sql)
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
@@ -91,11 +91,11 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub RefreshGridData(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(FilterLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
+        UpdateDayCountLabel(_endDateLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
     End Sub
 
     Private Sub ReloadGridData(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(FilterLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
+        UpdateDayCountLabel(_endDateLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
     End Sub
 
     Private Sub OpenPreviewWindow(sender As Object, e As EventArgs)
@@ -109,20 +109,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
@@ -140,20 +140,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
@@ -171,20 +171,20 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = SelectedItems.Length
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = SelectedItems.Length
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBarStockOpname, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
                 ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
@@ -207,11 +207,11 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 fileTable = DataAccess2.FillDataTable("" & DataAccess.BuildQualifiedPath("", "") & "" & ContextName & "')", "")
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = fileTable.Rows.Count
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = fileTable.Rows.Count
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 filePath = String.Empty
                 extension = String.Empty
@@ -222,8 +222,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
 
                 For Each row As DataRow In fileTable.Rows
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     If File.Exists(CStr(row(""))) Then
                         filePath = CStr(row(""))
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class BatchProcessForm3
                 DataAccess.ControlTypeName = "" & DataAccess.BuildQualifiedPath("", "") & "" & ContextName & "')"
                 fileTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "")
 
-                ProgressBarStockOpname.Properties.Step = 1
-                ProgressBarStockOpname.Properties.PercentView = True
-                ProgressBarStockOpname.Properties.Maximum = fileTable.Rows.Count
-                ProgressBarStockOpname.Properties.Minimum = 0
-                ProgressBarStockOpname.EditValue = 0
+                GetProgressBar.Properties.Step = 1
+                GetProgressBar.Properties.PercentView = True
+                GetProgressBar.Properties.Maximum = fileTable.Rows.Count
+                GetProgressBar.Properties.Minimum = 0
+                GetProgressBar.EditValue = 0
 
                 filePath = String.Empty
                 extension = String.Empty
@@ -284,8 +284,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
 
                 For Each row As DataRow In fileTable.Rows
-                    ProgressBarStockOpname.PerformStep()
-                    ProgressBarStockOpname.Update()
+                    GetProgressBar.PerformStep()
+                    GetProgressBar.Update()
                     Application.DoEvents()
                     If File.Exists(CStr(row(""))) Then
                         filePath = CStr(row(""))
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub ShowStatusNotice(sender As Object, e As EventArgs)
-        GridHelper.ExportGridToFile(ReportGridView, ProgressBarStockOpname, Nothing, False, String.Empty, False)
+        GridHelper.ExportGridToFile(ReportGridView, GetProgressBar, Nothing, False, String.Empty, False)
     End Sub
 
     Private Sub DrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)

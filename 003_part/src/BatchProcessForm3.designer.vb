@@ -42,7 +42,7 @@ Partial NotInheritable Class BatchProcessForm3
     Friend WithEvents RemoveRecipientButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents RecipientLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RecipientLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents GetProgressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents ProgressGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ProgressLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ShowProgressCheck As DevExpress.XtraEditors.CheckEdit

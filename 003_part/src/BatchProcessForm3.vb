@@ -141,16 +141,16 @@ Partial Public NotInheritable Class BatchProcessForm3
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me._startDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetToDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._startDateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._endDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.EndDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._endDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me._periodLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._periodLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._periodCaption = New Label()
         Me._periodSpin = New DevExpress.XtraEditors.SpinEdit()
         Me._periodUnitLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._periodNoteEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PercentTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._periodNoteLabel = New DevExpress.XtraEditors.LabelControl()
         Me._periodApplyButton = New DevExpress.XtraEditors.SimpleButton()
         Me._periodHintLabel = New DevExpress.XtraEditors.LabelControl()
@@ -160,8 +160,8 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me._optionsCaption = New Label()
         Me._optionsSpin = New DevExpress.XtraEditors.SpinEdit()
         Me._optionsValueLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._optionsLookup = New DevExpress.XtraEditors.LookUpEdit()
-        Me._optionsDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetRegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._optionsDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me._optionsEndDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me._optionsEndDateLabel = New DevExpress.XtraEditors.LabelControl()
@@ -184,23 +184,23 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me._exportGroup = New DevExpress.XtraEditors.GroupControl()
         Me._exportButton2 = New DevExpress.XtraEditors.SimpleButton()
         Me._gridTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._recordsGrid = New DevExpress.XtraGrid.GridControl()
-        Me._recordsView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetReportGrid = New DevExpress.XtraGrid.GridControl()
+        Me.ReportGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._gridContextMenu = New ContextMenuStrip()
         Me._gridCopyMenuItem = New ToolStripMenuItem()
         Me._gridPasteMenuItem = New ToolStripMenuItem()
         Me._gridFilterGroup = New DevExpress.XtraEditors.GroupControl()
         Me._gridFilterButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._gridFilterCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.ModeCheckEdit = New DevExpress.XtraEditors.CheckEdit()
         Me._gridSortGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._gridSortCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me._gridGroupCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckB = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetActiveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me._gridResetButton = New DevExpress.XtraEditors.SimpleButton()
         Me._gridOptionsGroup = New DevExpress.XtraEditors.GroupControl()
         Me._gridOptionsButton = New DevExpress.XtraEditors.SimpleButton()
         Me._gridFooterGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._gridFooterCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me._gridHeaderCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetDeletedCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetArchivedCheck = New DevExpress.XtraEditors.CheckEdit()
         Me._gridSelectButton = New DevExpress.XtraEditors.SimpleButton()
         Me._gridDetailGroup = New DevExpress.XtraEditors.GroupControl()
         Me._gridDetailButton = New DevExpress.XtraEditors.SimpleButton()
@@ -210,22 +210,22 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me.gridDetailClearButton = New DevExpress.XtraEditors.SimpleButton()
         Me.footerTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.footerGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.footerCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.footerVisibleCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckK = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckH = New DevExpress.XtraEditors.CheckEdit()
         Me.footerButton = New DevExpress.XtraEditors.SimpleButton()
         Me.footerLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.footerLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.footerBoldCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.footerItalicCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.footerUnderlineCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.footerStrikeCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckC = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckE = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckA = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckD = New DevExpress.XtraEditors.CheckEdit()
         Me.footerWrapCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.footerShrinkCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckG = New DevExpress.XtraEditors.CheckEdit()
         Me.footerTextLabel = New DevExpress.XtraEditors.LabelControl()
         Me.footerTextLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.themeGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.themeCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.themeDarkCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckF = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckSpaces = New DevExpress.XtraEditors.CheckEdit()
         Me.themeApplyButton = New DevExpress.XtraEditors.SimpleButton()
         Me.themeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.themeResetButton = New DevExpress.XtraEditors.SimpleButton()
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me.RemoveRecipientButton = New DevExpress.XtraEditors.SimpleButton()
         Me.RecipientLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.RecipientLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.GetProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
         Me.ProgressGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ProgressLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ShowProgressCheck = New DevExpress.XtraEditors.CheckEdit()
@@ -309,19 +309,19 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me.ExpiryDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.SuspendLayout()
         Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me._detailsTabPage, Me._historyTabPage, Me._gridTabPage, Me.footerTabPage, Me.GeneralTabPage, Me.AdvancedTabPage, Me.SecurityTabPage, Me.LoggingTabPage})
-        Me._recordsGrid.MainView = Me._recordsView
-        Me._recordsView.GridControl = Me._recordsGrid
+        Me.GetReportGrid.MainView = Me.ReportGridView
+        Me.ReportGridView.GridControl = Me.GetReportGrid
         Me._gridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._gridCopyMenuItem, Me._gridPasteMenuItem})
-        Me._startDateEdit.Name = "_startDateEdit"
+        Me.GetToDateEdit.Name = "_startDateEdit"
         Me._startDateLabel.Name = "_startDateLabel"
-        Me._endDateEdit.Name = "_endDateEdit"
+        Me.EndDateEdit.Name = "_endDateEdit"
         Me._endDateLabel.Name = "_endDateLabel"
         Me._periodLabel.Name = "_periodLabel"
-        Me._periodLookup.Name = "_periodLookup"
+        Me.GetCategoryLookUp.Name = "_periodLookup"
         Me._periodCaption.Name = "_periodCaption"
         Me._periodSpin.Name = "_periodSpin"
         Me._periodUnitLabel.Name = "_periodUnitLabel"
-        Me._periodNoteEdit.Name = "_periodNoteEdit"
+        Me.PercentTextEdit.Name = "_periodNoteEdit"
         Me._periodNoteLabel.Name = "_periodNoteLabel"
         Me._periodApplyButton.Name = "_periodApplyButton"
         Me._periodHintLabel.Name = "_periodHintLabel"
@@ -331,8 +331,8 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me._optionsCaption.Name = "_optionsCaption"
         Me._optionsSpin.Name = "_optionsSpin"
         Me._optionsValueLabel.Name = "_optionsValueLabel"
-        Me._optionsLookup.Name = "_optionsLookup"
-        Me._optionsDateEdit.Name = "_optionsDateEdit"
+        Me.GetRegionLookUp.Name = "_optionsLookup"
+        Me.StartDateEdit.Name = "_optionsDateEdit"
         Me._optionsDateLabel.Name = "_optionsDateLabel"
         Me._optionsEndDateEdit.Name = "_optionsEndDateEdit"
         Me._optionsEndDateLabel.Name = "_optionsEndDateLabel"
@@ -354,16 +354,16 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me._exportButton2.Name = "_exportButton2"
         Me._gridFilterGroup.Name = "_gridFilterGroup"
         Me._gridFilterButton.Name = "_gridFilterButton"
-        Me._gridFilterCheck.Name = "_gridFilterCheck"
+        Me.ModeCheckEdit.Name = "_gridFilterCheck"
         Me._gridSortGroup.Name = "_gridSortGroup"
-        Me._gridSortCheck.Name = "_gridSortCheck"
-        Me._gridGroupCheck.Name = "_gridGroupCheck"
+        Me.GetCheckB.Name = "_gridSortCheck"
+        Me.GetActiveCheck.Name = "_gridGroupCheck"
         Me._gridResetButton.Name = "_gridResetButton"
         Me._gridOptionsGroup.Name = "_gridOptionsGroup"
         Me._gridOptionsButton.Name = "_gridOptionsButton"
         Me._gridFooterGroup.Name = "_gridFooterGroup"
-        Me._gridFooterCheck.Name = "_gridFooterCheck"
-        Me._gridHeaderCheck.Name = "_gridHeaderCheck"
+        Me.GetDeletedCheck.Name = "_gridFooterCheck"
+        Me.GetArchivedCheck.Name = "_gridHeaderCheck"
         Me._gridSelectButton.Name = "_gridSelectButton"
         Me._gridDetailGroup.Name = "_gridDetailGroup"
         Me._gridDetailButton.Name = "_gridDetailButton"
@@ -372,22 +372,22 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me._gridDetailClearButton2.Name = "_gridDetailClearButton2"
         Me.gridDetailClearButton.Name = "gridDetailClearButton"
         Me.footerGroup.Name = "footerGroup"
-        Me.footerCheck.Name = "footerCheck"
-        Me.footerVisibleCheck.Name = "footerVisibleCheck"
+        Me.GetCheckK.Name = "footerCheck"
+        Me.GetCheckH.Name = "footerVisibleCheck"
         Me.footerButton.Name = "footerButton"
         Me.footerLookup.Name = "footerLookup"
         Me.footerLabel.Name = "footerLabel"
-        Me.footerBoldCheck.Name = "footerBoldCheck"
-        Me.footerItalicCheck.Name = "footerItalicCheck"
-        Me.footerUnderlineCheck.Name = "footerUnderlineCheck"
-        Me.footerStrikeCheck.Name = "footerStrikeCheck"
+        Me.GetCheckC.Name = "footerBoldCheck"
+        Me.GetCheckE.Name = "footerItalicCheck"
+        Me.GetCheckA.Name = "footerUnderlineCheck"
+        Me.GetCheckD.Name = "footerStrikeCheck"
         Me.footerWrapCheck.Name = "footerWrapCheck"
-        Me.footerShrinkCheck.Name = "footerShrinkCheck"
+        Me.GetCheckG.Name = "footerShrinkCheck"
         Me.footerTextLabel.Name = "footerTextLabel"
         Me.footerTextLookup.Name = "footerTextLookup"
         Me.themeGroup.Name = "themeGroup"
-        Me.themeCheck.Name = "themeCheck"
-        Me.themeDarkCheck.Name = "themeDarkCheck"
+        Me.GetCheckF.Name = "themeCheck"
+        Me.GetCheckSpaces.Name = "themeDarkCheck"
         Me.themeApplyButton.Name = "themeApplyButton"
         Me.themeLabel.Name = "themeLabel"
         Me.themeResetButton.Name = "themeResetButton"
@@ -436,7 +436,7 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me.RemoveRecipientButton.Name = "RemoveRecipientButton"
         Me.RecipientLookUp.Name = "RecipientLookUp"
         Me.RecipientLabel.Name = "RecipientLabel"
-        Me.ProgressBar.Name = "ProgressBar"
+        Me.GetProgressBar.Name = "ProgressBar"
         Me.ProgressGroup.Name = "ProgressGroup"
         Me.ProgressLookUp.Name = "ProgressLookUp"
         Me.ShowProgressCheck.Name = "ShowProgressCheck"
@@ -464,24 +464,24 @@ Partial Public NotInheritable Class BatchProcessForm3
         Me.PortSpin.Name = "PortSpin"
         Me.AdjustDatesButton.Name = "AdjustDatesButton"
         Me.ExpiryDateEdit.Name = "ExpiryDateEdit"
-        Me._recordsGrid.Name = "_recordsGrid"
+        Me.GetReportGrid.Name = "_recordsGrid"
         Me.MainTabControl.Name = "MainTabControl"
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._startDateEdit, Me._startDateLabel, Me._endDateEdit, Me._endDateLabel, Me._periodLabel, Me._periodLookup, _
-            Me._periodCaption, Me._periodSpin, Me._periodUnitLabel, Me._periodNoteEdit, Me._periodNoteLabel, Me._periodApplyButton, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetToDateEdit, Me._startDateLabel, Me.EndDateEdit, Me._endDateLabel, Me._periodLabel, Me.GetCategoryLookUp, _
+            Me._periodCaption, Me._periodSpin, Me._periodUnitLabel, Me.PercentTextEdit, Me._periodNoteLabel, Me._periodApplyButton, _
             Me._periodHintLabel, Me._optionsGroup2, Me._optionsLabel, Me._optionsButton, Me._optionsCaption, Me._optionsSpin, _
-            Me._optionsValueLabel, Me._optionsLookup, Me._optionsDateEdit, Me._optionsDateLabel, Me._optionsEndDateEdit, Me._optionsEndDateLabel, _
+            Me._optionsValueLabel, Me.GetRegionLookUp, Me.StartDateEdit, Me._optionsDateLabel, Me._optionsEndDateEdit, Me._optionsEndDateLabel, _
             Me._optionsTotalCaption, Me._optionsSearchEdit, Me._optionsSearchLabel, Me._optionsSpinTwo, Me._optionsCalculateButton, Me._optionsResetButton, _
             Me._detailsGroup, Me._detailsSendButton, Me._historyGroup, Me._historyClearButton, Me._historyFilterGroup, Me._historyFilterButton, _
             Me._historyDetailGroup, Me._historyDetailButton, Me._exportGroup, Me._exportButton2, Me._gridFilterGroup, Me._gridFilterButton, _
-            Me._gridFilterCheck, Me._gridSortGroup, Me._gridSortCheck, Me._gridGroupCheck, Me._gridResetButton, Me._gridOptionsGroup, _
-            Me._gridOptionsButton, Me._gridFooterGroup, Me._gridFooterCheck, Me._gridHeaderCheck, Me._gridSelectButton, Me._gridDetailGroup, _
+            Me.ModeCheckEdit, Me._gridSortGroup, Me.GetCheckB, Me.GetActiveCheck, Me._gridResetButton, Me._gridOptionsGroup, _
+            Me._gridOptionsButton, Me._gridFooterGroup, Me.GetDeletedCheck, Me.GetArchivedCheck, Me._gridSelectButton, Me._gridDetailGroup, _
             Me._gridDetailButton, Me._gridDetailEdit, Me._gridDetailLabel, Me._gridDetailClearButton2, Me.gridDetailClearButton, Me.footerGroup, _
-            Me.footerCheck, Me.footerVisibleCheck, Me.footerButton, Me.footerLookup, Me.footerLabel, Me.footerBoldCheck, _
-            Me.footerItalicCheck, Me.footerUnderlineCheck, Me.footerStrikeCheck, Me.footerWrapCheck, Me.footerShrinkCheck, Me.footerTextLabel, _
-            Me.footerTextLookup, Me.themeGroup, Me.themeCheck, Me.themeDarkCheck, Me.themeApplyButton, Me.themeLabel, _
+            Me.GetCheckK, Me.GetCheckH, Me.footerButton, Me.footerLookup, Me.footerLabel, Me.GetCheckC, _
+            Me.GetCheckE, Me.GetCheckA, Me.GetCheckD, Me.footerWrapCheck, Me.GetCheckG, Me.footerTextLabel, _
+            Me.footerTextLookup, Me.themeGroup, Me.GetCheckF, Me.GetCheckSpaces, Me.themeApplyButton, Me.themeLabel, _
             Me.themeResetButton, Me.themeAccentCheck, Me.themeSaveButton, Me.themeCancelButton, Me.themeOpenButton, Me.logClearButton, _
             Me.logDateEdit, Me.logDateLabel, Me.logLookup, Me.logLabel, Me.NoteMemo, Me.ConnectionGroup, _
             Me.AutoSaveCheck, Me.BrowseButton, Me.ServerLookUp, Me.ServerLabel, Me.CredentialsGroup, Me.TestConnectionButton, _
@@ -489,12 +489,12 @@ Partial Public NotInheritable Class BatchProcessForm3
             Me.LogLevelLookUp, Me.LogLevelLabel, Me.RetentionGroup, Me.PurgeButton, Me.ArchiveButton, Me.ArchiveLookUp, _
             Me.ArchiveLabel, Me.ScheduleGroup, Me.ScheduleButton, Me.StartButton, Me.ScheduleLookUp, Me.ScheduleLabel, _
             Me.NotifyGroup, Me.NotifyButton, Me.CancelButton, Me.NotifyLookUp, Me.NotifyLabel, Me.RecipientsGroup, _
-            Me.AddRecipientButton, Me.RemoveRecipientButton, Me.RecipientLookUp, Me.RecipientLabel, Me.ProgressBar, Me.ProgressGroup, _
+            Me.AddRecipientButton, Me.RemoveRecipientButton, Me.RecipientLookUp, Me.RecipientLabel, Me.GetProgressBar, Me.ProgressGroup, _
             Me.ProgressLookUp, Me.ShowProgressCheck, Me.ProgressLabel, Me.CloseButton, Me.TitleTextBox, Me.TitleLabel, _
             Me.EnabledCheck, Me.OptionsGroup, Me.PathTextBox, Me.PathLabel, Me.OpenPathButton, Me.PathGroup, _
             Me.UserTextBox, Me.UserLabel, Me.SelectUserButton, Me.HintLabel, Me.TimeoutSpin, Me.TimeoutUnitLabel, _
             Me.RetrySpin, Me.RetryGroup, Me.RetryHintLabel, Me.PortTextBox, Me.PortLabel, Me.PortSpin, _
-            Me.AdjustDatesButton, Me.ExpiryDateEdit, Me._recordsGrid, Me.MainTabControl})
+            Me.AdjustDatesButton, Me.ExpiryDateEdit, Me.GetReportGrid, Me.MainTabControl})
         Me.Controls.Add(layout)
         Me.Name = "BatchProcessForm3"
         Me.ResumeLayout(False)

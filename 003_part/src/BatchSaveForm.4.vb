@@ -210,7 +210,7 @@ Partial Public NotInheritable Class BatchSaveForm
                             _savedIdText = GridHelper.JoinIntegerList(_savedIds, CallerVerifier.GetString2(-1144066343), True)
 
                             ClearButton.Enabled = True
-                            SimpleButton2.Enabled = False
+                            ExitButton.Enabled = False
                             Return True
                         Else
                             sqlTrans.Rollback()
@@ -433,7 +433,7 @@ Partial Public NotInheritable Class BatchSaveForm
 
                             End If
                             ClearButton.Enabled = True
-                            SimpleButton2.Enabled = False
+                            ExitButton.Enabled = False
                             Return True
                         Else
                             sqlTrans.Rollback()

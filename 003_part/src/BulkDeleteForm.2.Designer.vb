@@ -30,7 +30,7 @@ Partial Public NotInheritable Class BulkDeleteForm
     Friend WithEvents TypeLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TypeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SourceLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents FilterTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ActionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton

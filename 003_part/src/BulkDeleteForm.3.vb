@@ -8,7 +8,7 @@ Partial Public NotInheritable Class BulkDeleteForm
     Private Sub ParseInput(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             _itemList = _filterValue.Replace(CallerVerifier.GetString2(-1144074022), String.Empty).Replace(CallerVerifier.GetString2(-1144100262), String.Empty).Split(","c)
-            InputEdit.Text = _filterValue
+            Field6Edit.Text = _filterValue
             SummaryTab.Text = CallerVerifier.GetString2(-1143201190) + _itemList.Length.ToString + CallerVerifier.GetString2(-1144100262)
             SourceLookup.Tag = CallerVerifier.GetString2(-1144149036) + DataAccess.Yes2 + CallerVerifier.GetString2(-1144149159)
             GridHelper.BindLookUpFromFile(SourceLookup, CStr(SourceLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
@@ -17,34 +17,34 @@ Partial Public NotInheritable Class BulkDeleteForm
             GridHelper.BindLookUpFromFile(LogLookup, CStr(LogLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
             PageLookup.Tag = CallerVerifier.GetString2(-1144255695) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255356), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
             GridHelper.BindLookUpFromFile(PageLookup, CStr(PageLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
-            VendorLookup.Tag = CallerVerifier.GetString2(-1144255378) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254987), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
-            GridHelper.BindLookUpFromFile(VendorLookup, CStr(VendorLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
+            OptionsLookup.Tag = CallerVerifier.GetString2(-1144255378) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254987), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
+            GridHelper.BindLookUpFromFile(OptionsLookup, CStr(OptionsLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
             CategoryLookup.Tag = CallerVerifier.GetString2(-1144244595) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244676), String.Empty, False) & CallerVerifier.GetString2(-1144244730)
             GridHelper.BindLookUpFromFile(CategoryLookup, CStr(CategoryLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), String.Empty, False, 12)
             OwnerLookup.Tag = CallerVerifier.GetString2(-1144245501) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144246381), String.Empty, False) & CallerVerifier.GetString2(-1144245108)
             RegionLookup.Tag = CallerVerifier.GetString2(-1144245169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244744), String.Empty, False) & CallerVerifier.GetString2(-1144244787)
             StatusLookup.Tag = CallerVerifier.GetString2(-1144244810) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244901), String.Empty, False) & CallerVerifier.GetString2(-1144244907)
             TypeLookup.Tag = CallerVerifier.GetString2(-1144244984) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244513), String.Empty, False) & CallerVerifier.GetString2(-1144244566)
-            GroupLookup.Tag = CallerVerifier.GetString2(-1144244454) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244089), String.Empty, False) & CallerVerifier.GetString2(-1144244113)
+            BarcodeLookup.Tag = CallerVerifier.GetString2(-1144244454) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244089), String.Empty, False) & CallerVerifier.GetString2(-1144244113)
             GridHelper.BindLookUpFromFile(OwnerLookup, CStr(OwnerLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242360), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(RegionLookup, CStr(RegionLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242397), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(StatusLookup, CStr(StatusLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232501), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(TypeLookup, CStr(TypeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232531), String.Empty, False, 12)
-            GridHelper.BindLookUpFromFile(GroupLookup, CStr(GroupLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144231946), String.Empty, False, 12)
-            ContactLookup.Tag = CallerVerifier.GetString2(-1144255518) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255665), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
-            GridHelper.BindLookUpFromFile(ContactLookup, CStr(ContactLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
+            GridHelper.BindLookUpFromFile(BarcodeLookup, CStr(BarcodeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144231946), String.Empty, False, 12)
+            TemplateLookup.Tag = CallerVerifier.GetString2(-1144255518) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255665), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
+            GridHelper.BindLookUpFromFile(TemplateLookup, CStr(TemplateLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
             FormatLookup.Tag = CallerVerifier.GetString2(-1144243024) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144243115), String.Empty, False) & CallerVerifier.GetString2(-1144243137)
             GridHelper.BindLookUpFromFile(FormatLookup, CStr(FormatLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258423), String.Empty, False, 12)
             DelimiterLookup.Tag = CallerVerifier.GetString2(-1143611839) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144256192), String.Empty, False) & CallerVerifier.GetString2(-1144256213)
             GridHelper.BindLookUpFromFile(DelimiterLookup, CStr(DelimiterLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256242), String.Empty, False, 12)
             EncodingLookup.Tag = CallerVerifier.GetString2(-1144310755) + TranslationModule.Translate(CallerVerifier.GetString2(-1143611424)) + CallerVerifier.GetString2(-1144310283) + TranslationModule.Translate(CallerVerifier.GetString2(-1143611429)) + CallerVerifier.GetString2(-1144310401) + TranslationModule.Translate(CallerVerifier.GetString2(-1143611518)) + CallerVerifier.GetString2(-1144185672)
             GridHelper.BindLookUpFromFile(EncodingLookup, CStr(EncodingLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            ProviderLookup.Tag = CallerVerifier.GetString2(-1144255011) + MainMenuHelper.DatabaseProvider + CallerVerifier.GetString2(-1143611573)
-            GridHelper.BindLookUpFromFile(ProviderLookup, CStr(ProviderLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099950), String.Empty, False, 12)
-            OptionLookup.Tag = CallerVerifier.GetString2(-1143611616)
-            GridHelper.BindLookUpFromFile(OptionLookup, CStr(OptionLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            ResponsibleLookup.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(ResponsibleLookup, CStr(ResponsibleLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
+            ConfirmLookup.Tag = CallerVerifier.GetString2(-1144255011) + MainMenuHelper.DatabaseProvider + CallerVerifier.GetString2(-1143611573)
+            GridHelper.BindLookUpFromFile(ConfirmLookup, CStr(ConfirmLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099950), String.Empty, False, 12)
+            AdminLookup2.Tag = CallerVerifier.GetString2(-1143611616)
+            GridHelper.BindLookUpFromFile(AdminLookup2, CStr(AdminLookup2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            AdminLookup.Tag = CallerVerifier.GetString2(-1144254832) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254495), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(AdminLookup, CStr(AdminLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class BulkDeleteForm
     End Sub
 
     Private Sub BuildSummaryOutput(sender As Object, e As EventArgs)
-        _commandText = CStr(CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143627090) & GridHelper.GetLookUpEditText(ContactLookup, False) & CallerVerifier.GetString2(-1144495519) & _filterValue.ToString() & CallerVerifier.GetString2(-1144100262))
+        _commandText = CStr(CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143627090) & GridHelper.GetLookUpEditText(TemplateLookup, False) & CallerVerifier.GetString2(-1144495519) & _filterValue.ToString() & CallerVerifier.GetString2(-1144100262))
         ExecuteCommand(_commandText)
     End Sub
 

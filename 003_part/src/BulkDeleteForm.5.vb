@@ -52,7 +52,7 @@ Partial Public NotInheritable Class BulkDeleteForm
     End Sub
 
     Private Sub SendWithOptions(sender As Object, e As EventArgs)
-        _commandText = CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143624210) & IIf(cb9.Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & CallerVerifier.GetString2(-1144495519) & _filterValue.ToString & CallerVerifier.GetString2(-1144100262)
+        _commandText = CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143624210) & IIf(NoticeCheck.Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & CallerVerifier.GetString2(-1144495519) & _filterValue.ToString & CallerVerifier.GetString2(-1144100262)
         ExecuteCommand(_commandText)
     End Sub
 
@@ -115,17 +115,17 @@ Partial Public NotInheritable Class BulkDeleteForm
                 ExportProgress.Update()
                 spid = JsonConvert.DeserializeObject(Of InvoiceModels.InvoiceDefaults)(AppHelper.ToStringOrEmpty(Row.Item(CallerVerifier.GetString2(-1144106641))))
                 If spid Is Nothing Then spid = New InvoiceModels.InvoiceDefaults
-                If CpvText.Text.Length > 0 Or cb10.Checked Then spid.CPV = CpvText.Text
-                If SchemeText.Text.Length > 0 Or cb10.Checked Then spid.Scheme = SchemeText.Text
+                If CpvText.Text.Length > 0 Or OrderStatusCheck.Checked Then spid.CPV = CpvText.Text
+                If SchemeText.Text.Length > 0 Or OrderStatusCheck.Checked Then spid.Scheme = SchemeText.Text
                 If SchemeVersionText.Text.Length > 0 Then spid.SchemeVersion = SchemeVersionText.Text
-                If Not cbTxt.Checked Then
-                    If DescriptionText.Text.Length > 0 Or cb10.Checked Then spid.itemInfoDescription = DescriptionText.Text
+                If Not OfficeCodeCheck.Checked Then
+                    If DescriptionText.Text.Length > 0 Or OrderStatusCheck.Checked Then spid.itemInfoDescription = DescriptionText.Text
                 Else
                     spid.itemInfoDescription = CStr(Row.Item(CallerVerifier.GetString2(-1144123753)))
                 End If
 
-                If SellerIdText.Text.Length > 0 Or cb10.Checked Then spid.sellerIdentifier = SellerIdText.Text
-                If CountryText.Text.Length > 0 Or cb10.Checked Then spid.countryOfOrigin = CountryText.Text
+                If SellerIdText.Text.Length > 0 Or OrderStatusCheck.Checked Then spid.sellerIdentifier = SellerIdText.Text
+                If CountryText.Text.Length > 0 Or OrderStatusCheck.Checked Then spid.countryOfOrigin = CountryText.Text
                 Dim json = JsonConvert.SerializeObject(spid)
                 AppHelper.LastReportPath = CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1143624353) & AppHelper.EscapeQuotes(json) & CallerVerifier.GetString2(-1143209505) & Row.Item(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
                 items.Add(AppHelper.LastReportPath)
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class BulkDeleteForm
     End Sub
 
     Private Sub UpdateItemInfoEnabled(sender As Object, e As EventArgs)
-        DescriptionText.Enabled = Not cbTxt.Checked
+        DescriptionText.Enabled = Not OfficeCodeCheck.Checked
     End Sub
 
     Private Sub HandleNoOp(sender As Object, e As EventArgs)

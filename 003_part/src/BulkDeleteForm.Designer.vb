@@ -134,7 +134,7 @@ Partial Class BulkDeleteForm
         Me.RefreshButton = New DevExpress.XtraEditors.SimpleButton()
         Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.OpenButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.DateLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SourceLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.ClearFilterButton = New DevExpress.XtraEditors.SimpleButton()
         Me.TypeLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.TypeLabel = New DevExpress.XtraEditors.LabelControl()
@@ -247,7 +247,7 @@ Partial Class BulkDeleteForm
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FilterGroup.SuspendLayout()
         CType(Me.BarcodeLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DateLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SourceLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TypeLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegionLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -498,7 +498,7 @@ Partial Class BulkDeleteForm
         Me.FilterGroup.Controls.Add(Me.RefreshButton)
         Me.FilterGroup.Controls.Add(Me.DateLabel)
         Me.FilterGroup.Controls.Add(Me.OpenButton)
-        Me.FilterGroup.Controls.Add(Me.DateLookup)
+        Me.FilterGroup.Controls.Add(Me.SourceLookup)
         Me.FilterGroup.Controls.Add(Me.ClearFilterButton)
         Me.FilterGroup.Controls.Add(Me.TypeLookup)
         Me.FilterGroup.Controls.Add(Me.TypeLabel)
@@ -634,18 +634,18 @@ Partial Class BulkDeleteForm
         '
         'DateLookup
         '
-        Me.DateLookup.Location = New System.Drawing.Point(137, 162)
-        Me.DateLookup.Name = CallerVerifier.GetString2(-1144228118)
-        Me.DateLookup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.DateLookup.Properties.NullText = ""
-        Me.DateLookup.Size = New System.Drawing.Size(226, 20)
+        Me.SourceLookup.Location = New System.Drawing.Point(137, 162)
+        Me.SourceLookup.Name = CallerVerifier.GetString2(-1144228118)
+        Me.SourceLookup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.SourceLookup.Properties.NullText = ""
+        Me.SourceLookup.Size = New System.Drawing.Size(226, 20)
         ToolTipTitleItem10.Text = CallerVerifier.GetString2(-1144102597)
         ToolTipItem10.LeftIndent = 6
         ToolTipItem10.Text = CallerVerifier.GetString2(-1144228103)
         SuperToolTip10.Items.Add(ToolTipTitleItem10)
         SuperToolTip10.Items.Add(ToolTipItem10)
-        Me.DateLookup.SuperTip = SuperToolTip10
-        Me.DateLookup.TabIndex = 561
+        Me.SourceLookup.SuperTip = SuperToolTip10
+        Me.SourceLookup.TabIndex = 561
         '
         'ClearFilterButton
         '
@@ -1838,7 +1838,7 @@ Partial Class BulkDeleteForm
         Me.FilterGroup.ResumeLayout(False)
         Me.FilterGroup.PerformLayout()
         CType(Me.BarcodeLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DateLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SourceLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TypeLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegionLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -1,20 +1,20 @@
 Partial Public NotInheritable Class CoinCounterForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents SpinEdit01 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit01 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents PictureEdit01 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents PictureEdit02 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit02 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit02 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents PictureEdit03 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit03 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit03 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents PictureEdit04 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit04 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit04 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents PictureEdit05 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit05 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit05 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents PictureEdit06 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit06 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit06 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents PictureEdit07 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit07 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit07 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button01 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button02 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button03 As DevExpress.XtraEditors.SimpleButton
@@ -32,19 +32,19 @@ Partial Public NotInheritable Class CoinCounterForm
     Friend WithEvents Button15 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PictureEdit08 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit08 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit08 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button17 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button18 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PictureEdit09 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit09 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit09 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button19 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents pictureEdit10 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit10 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit10 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button21 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button22 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents pictureEdit11 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents spinEdit11 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit11 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents tenCentMinusButton As DevExpress.XtraEditors.SimpleButton
 End Class

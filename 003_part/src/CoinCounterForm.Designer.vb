@@ -3,20 +3,20 @@ Partial Class CoinCounterForm
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.SpinEdit01 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit01 = New DevExpress.XtraEditors.SpinEdit()
         Me.PictureEdit01 = New DevExpress.XtraEditors.PictureEdit()
         Me.PictureEdit02 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit02 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit02 = New DevExpress.XtraEditors.SpinEdit()
         Me.PictureEdit03 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit03 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit03 = New DevExpress.XtraEditors.SpinEdit()
         Me.PictureEdit04 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit04 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit04 = New DevExpress.XtraEditors.SpinEdit()
         Me.PictureEdit05 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit05 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit05 = New DevExpress.XtraEditors.SpinEdit()
         Me.PictureEdit06 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit06 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit06 = New DevExpress.XtraEditors.SpinEdit()
         Me.PictureEdit07 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit07 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit07 = New DevExpress.XtraEditors.SpinEdit()
         Me.Button01 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button02 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button03 = New DevExpress.XtraEditors.SimpleButton()
@@ -34,19 +34,19 @@ Partial Class CoinCounterForm
         Me.Button15 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button16 = New DevExpress.XtraEditors.SimpleButton()
         Me.PictureEdit08 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit08 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit08 = New DevExpress.XtraEditors.SpinEdit()
         Me.Button17 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button18 = New DevExpress.XtraEditors.SimpleButton()
         Me.PictureEdit09 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit09 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit09 = New DevExpress.XtraEditors.SpinEdit()
         Me.Button19 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button20 = New DevExpress.XtraEditors.SimpleButton()
         Me.PictureEdit10 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit10 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit10 = New DevExpress.XtraEditors.SpinEdit()
         Me.Button21 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button22 = New DevExpress.XtraEditors.SimpleButton()
         Me.PictureEdit11 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SpinEdit11 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit11 = New DevExpress.XtraEditors.SpinEdit()
         Me.Button23 = New DevExpress.XtraEditors.SimpleButton()
         Me.TenCentMinusButton = New DevExpress.XtraEditors.SimpleButton()
         Me.TenCentPicture = New DevExpress.XtraEditors.PictureEdit()
@@ -70,28 +70,28 @@ Partial Class CoinCounterForm
         Me.CoinsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ResultGroup = New DevExpress.XtraEditors.GroupControl()
         Me.SpareButtonFour = New DevExpress.XtraEditors.SimpleButton()
-        CType(Me.SpinEdit01.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit01.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit01.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit02.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit02.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit02.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit03.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit03.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit03.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit04.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit04.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit04.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit05.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit05.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit05.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit06.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit06.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit06.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit07.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit07.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit07.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit08.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit08.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit08.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit09.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit09.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit09.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TenCentPicture.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TenCentSpin.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FiveCentPicture.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -109,22 +109,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit01
         '
-        Me.SpinEdit01.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit01.Location = New System.Drawing.Point(135, 25)
-        Me.SpinEdit01.Name = "SpinEdit01"
-        Me.SpinEdit01.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit01.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit01.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit01.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit01.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit01.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit01.Properties.Mask.BeepOnError = True
-        Me.SpinEdit01.Properties.Mask.EditMask = "d"
-        Me.SpinEdit01.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit01.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit01.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit01.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit01.TabIndex = 553
+        Me.GetSpinEdit01.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit01.Location = New System.Drawing.Point(135, 25)
+        Me.GetSpinEdit01.Name = "SpinEdit01"
+        Me.GetSpinEdit01.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit01.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit01.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit01.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit01.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit01.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit01.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit01.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit01.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit01.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit01.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit01.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit01.TabIndex = 553
         '
         'PictureEdit01
         '
@@ -148,22 +148,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit02
         '
-        Me.SpinEdit02.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit02.Location = New System.Drawing.Point(135, 100)
-        Me.SpinEdit02.Name = "SpinEdit02"
-        Me.SpinEdit02.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit02.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit02.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit02.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit02.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit02.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit02.Properties.Mask.BeepOnError = True
-        Me.SpinEdit02.Properties.Mask.EditMask = "d"
-        Me.SpinEdit02.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit02.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit02.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit02.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit02.TabIndex = 557
+        Me.GetSpinEdit02.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit02.Location = New System.Drawing.Point(135, 100)
+        Me.GetSpinEdit02.Name = "SpinEdit02"
+        Me.GetSpinEdit02.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit02.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit02.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit02.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit02.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit02.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit02.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit02.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit02.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit02.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit02.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit02.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit02.TabIndex = 557
         '
         'PictureEdit03
         '
@@ -177,22 +177,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit03
         '
-        Me.SpinEdit03.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit03.Location = New System.Drawing.Point(135, 175)
-        Me.SpinEdit03.Name = "SpinEdit03"
-        Me.SpinEdit03.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit03.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit03.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit03.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit03.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit03.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit03.Properties.Mask.BeepOnError = True
-        Me.SpinEdit03.Properties.Mask.EditMask = "d"
-        Me.SpinEdit03.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit03.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit03.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit03.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit03.TabIndex = 559
+        Me.GetSpinEdit03.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit03.Location = New System.Drawing.Point(135, 175)
+        Me.GetSpinEdit03.Name = "SpinEdit03"
+        Me.GetSpinEdit03.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit03.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit03.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit03.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit03.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit03.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit03.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit03.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit03.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit03.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit03.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit03.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit03.TabIndex = 559
         '
         'PictureEdit04
         '
@@ -206,22 +206,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit04
         '
-        Me.SpinEdit04.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit04.Location = New System.Drawing.Point(135, 250)
-        Me.SpinEdit04.Name = "SpinEdit04"
-        Me.SpinEdit04.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit04.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit04.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit04.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit04.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit04.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit04.Properties.Mask.BeepOnError = True
-        Me.SpinEdit04.Properties.Mask.EditMask = "d"
-        Me.SpinEdit04.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit04.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit04.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit04.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit04.TabIndex = 561
+        Me.GetSpinEdit04.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit04.Location = New System.Drawing.Point(135, 250)
+        Me.GetSpinEdit04.Name = "SpinEdit04"
+        Me.GetSpinEdit04.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit04.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit04.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit04.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit04.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit04.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit04.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit04.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit04.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit04.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit04.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit04.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit04.TabIndex = 561
         '
         'PictureEdit05
         '
@@ -235,22 +235,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit05
         '
-        Me.SpinEdit05.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit05.Location = New System.Drawing.Point(135, 327)
-        Me.SpinEdit05.Name = "SpinEdit05"
-        Me.SpinEdit05.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit05.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit05.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit05.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit05.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit05.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit05.Properties.Mask.BeepOnError = True
-        Me.SpinEdit05.Properties.Mask.EditMask = "d"
-        Me.SpinEdit05.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit05.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit05.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit05.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit05.TabIndex = 563
+        Me.GetSpinEdit05.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit05.Location = New System.Drawing.Point(135, 327)
+        Me.GetSpinEdit05.Name = "SpinEdit05"
+        Me.GetSpinEdit05.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit05.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit05.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit05.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit05.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit05.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit05.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit05.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit05.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit05.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit05.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit05.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit05.TabIndex = 563
         '
         'PictureEdit06
         '
@@ -264,22 +264,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit06
         '
-        Me.SpinEdit06.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit06.Location = New System.Drawing.Point(135, 399)
-        Me.SpinEdit06.Name = "SpinEdit06"
-        Me.SpinEdit06.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit06.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit06.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit06.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit06.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit06.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit06.Properties.Mask.BeepOnError = True
-        Me.SpinEdit06.Properties.Mask.EditMask = "d"
-        Me.SpinEdit06.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit06.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit06.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit06.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit06.TabIndex = 565
+        Me.GetSpinEdit06.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit06.Location = New System.Drawing.Point(135, 399)
+        Me.GetSpinEdit06.Name = "SpinEdit06"
+        Me.GetSpinEdit06.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit06.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit06.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit06.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit06.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit06.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit06.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit06.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit06.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit06.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit06.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit06.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit06.TabIndex = 565
         '
         'PictureEdit07
         '
@@ -293,22 +293,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit07
         '
-        Me.SpinEdit07.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit07.Location = New System.Drawing.Point(135, 475)
-        Me.SpinEdit07.Name = "SpinEdit07"
-        Me.SpinEdit07.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit07.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit07.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit07.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit07.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit07.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit07.Properties.Mask.BeepOnError = True
-        Me.SpinEdit07.Properties.Mask.EditMask = "d"
-        Me.SpinEdit07.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit07.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit07.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit07.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit07.TabIndex = 567
+        Me.GetSpinEdit07.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit07.Location = New System.Drawing.Point(135, 475)
+        Me.GetSpinEdit07.Name = "SpinEdit07"
+        Me.GetSpinEdit07.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit07.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit07.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit07.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit07.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit07.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit07.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit07.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit07.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit07.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit07.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit07.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit07.TabIndex = 567
         '
         'Button01
         '
@@ -514,22 +514,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit08
         '
-        Me.SpinEdit08.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit08.Location = New System.Drawing.Point(332, 25)
-        Me.SpinEdit08.Name = "SpinEdit08"
-        Me.SpinEdit08.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit08.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit08.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit08.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit08.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit08.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit08.Properties.Mask.BeepOnError = True
-        Me.SpinEdit08.Properties.Mask.EditMask = "d"
-        Me.SpinEdit08.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit08.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit08.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit08.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit08.TabIndex = 583
+        Me.GetSpinEdit08.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit08.Location = New System.Drawing.Point(332, 25)
+        Me.GetSpinEdit08.Name = "SpinEdit08"
+        Me.GetSpinEdit08.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit08.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit08.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit08.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit08.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit08.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit08.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit08.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit08.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit08.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit08.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit08.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit08.TabIndex = 583
         '
         'Button17
         '
@@ -567,22 +567,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit09
         '
-        Me.SpinEdit09.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit09.Location = New System.Drawing.Point(332, 100)
-        Me.SpinEdit09.Name = "SpinEdit09"
-        Me.SpinEdit09.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit09.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit09.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit09.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit09.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit09.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit09.Properties.Mask.BeepOnError = True
-        Me.SpinEdit09.Properties.Mask.EditMask = "d"
-        Me.SpinEdit09.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit09.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit09.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit09.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit09.TabIndex = 587
+        Me.GetSpinEdit09.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit09.Location = New System.Drawing.Point(332, 100)
+        Me.GetSpinEdit09.Name = "SpinEdit09"
+        Me.GetSpinEdit09.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit09.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit09.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit09.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit09.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit09.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit09.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit09.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit09.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit09.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit09.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit09.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit09.TabIndex = 587
         '
         'Button19
         '
@@ -620,22 +620,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit10
         '
-        Me.SpinEdit10.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit10.Location = New System.Drawing.Point(332, 175)
-        Me.SpinEdit10.Name = "SpinEdit10"
-        Me.SpinEdit10.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit10.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit10.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit10.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit10.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit10.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit10.Properties.Mask.BeepOnError = True
-        Me.SpinEdit10.Properties.Mask.EditMask = "d"
-        Me.SpinEdit10.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit10.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit10.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit10.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit10.TabIndex = 591
+        Me.GetSpinEdit10.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit10.Location = New System.Drawing.Point(332, 175)
+        Me.GetSpinEdit10.Name = "SpinEdit10"
+        Me.GetSpinEdit10.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit10.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit10.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit10.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit10.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit10.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit10.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit10.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit10.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit10.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit10.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit10.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit10.TabIndex = 591
         '
         'Button21
         '
@@ -673,22 +673,22 @@ Partial Class CoinCounterForm
         '
         'SpinEdit11
         '
-        Me.SpinEdit11.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.SpinEdit11.Location = New System.Drawing.Point(332, 250)
-        Me.SpinEdit11.Name = "SpinEdit11"
-        Me.SpinEdit11.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SpinEdit11.Properties.Appearance.Options.UseFont = True
-        Me.SpinEdit11.Properties.Appearance.Options.UseTextOptions = True
-        Me.SpinEdit11.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SpinEdit11.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit11.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
-        Me.SpinEdit11.Properties.Mask.BeepOnError = True
-        Me.SpinEdit11.Properties.Mask.EditMask = "d"
-        Me.SpinEdit11.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
-        Me.SpinEdit11.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.SpinEdit11.Properties.ValidateOnEnterKey = True
-        Me.SpinEdit11.Size = New System.Drawing.Size(98, 30)
-        Me.SpinEdit11.TabIndex = 595
+        Me.GetSpinEdit11.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GetSpinEdit11.Location = New System.Drawing.Point(332, 250)
+        Me.GetSpinEdit11.Name = "SpinEdit11"
+        Me.GetSpinEdit11.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSpinEdit11.Properties.Appearance.Options.UseFont = True
+        Me.GetSpinEdit11.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSpinEdit11.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSpinEdit11.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit11.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        Me.GetSpinEdit11.Properties.Mask.BeepOnError = True
+        Me.GetSpinEdit11.Properties.Mask.EditMask = "d"
+        Me.GetSpinEdit11.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
+        Me.GetSpinEdit11.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetSpinEdit11.Properties.ValidateOnEnterKey = True
+        Me.GetSpinEdit11.Size = New System.Drawing.Size(98, 30)
+        Me.GetSpinEdit11.TabIndex = 595
         '
         'Button23
         '
@@ -955,18 +955,18 @@ Partial Class CoinCounterForm
         'CoinsGroup
         '
         Me.CoinsGroup.Controls.Add(Me.PictureEdit01)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit01)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit01)
         Me.CoinsGroup.Controls.Add(Me.OneCentSpin)
         Me.CoinsGroup.Controls.Add(Me.TwoCentSpin)
         Me.CoinsGroup.Controls.Add(Me.FiveCentSpin)
         Me.CoinsGroup.Controls.Add(Me.TenCentSpin)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit11)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit10)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit09)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit08)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit02)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit03)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit04)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit11)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit10)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit09)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit08)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit02)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit03)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit04)
         Me.CoinsGroup.Controls.Add(Me.PictureEdit02)
         Me.CoinsGroup.Controls.Add(Me.SpareButtonThree)
         Me.CoinsGroup.Controls.Add(Me.OneCentMinusButton)
@@ -974,14 +974,14 @@ Partial Class CoinCounterForm
         Me.CoinsGroup.Controls.Add(Me.OneCentPicture)
         Me.CoinsGroup.Controls.Add(Me.PictureEdit04)
         Me.CoinsGroup.Controls.Add(Me.SpareButtonTwo)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit05)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit05)
         Me.CoinsGroup.Controls.Add(Me.TwoCentMinusButton)
         Me.CoinsGroup.Controls.Add(Me.PictureEdit05)
         Me.CoinsGroup.Controls.Add(Me.TwoCentPicture)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit06)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit06)
         Me.CoinsGroup.Controls.Add(Me.PictureEdit06)
         Me.CoinsGroup.Controls.Add(Me.SpareButtonOne)
-        Me.CoinsGroup.Controls.Add(Me.SpinEdit07)
+        Me.CoinsGroup.Controls.Add(Me.GetSpinEdit07)
         Me.CoinsGroup.Controls.Add(Me.FiveCentMinusButton)
         Me.CoinsGroup.Controls.Add(Me.PictureEdit07)
         Me.CoinsGroup.Controls.Add(Me.FiveCentPicture)
@@ -1054,28 +1054,28 @@ Partial Class CoinCounterForm
         Me.Name = "CoinCounterForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Dahili Röle Kartı"
-        CType(Me.SpinEdit01.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit01.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit01.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit02.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit02.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit02.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit03.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit03.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit03.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit04.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit04.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit04.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit05.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit05.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit05.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit06.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit06.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit06.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit07.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit07.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit07.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit08.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit08.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit08.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit09.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit09.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit09.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit10.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit10.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit10.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TenCentPicture.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TenCentSpin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FiveCentPicture.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -42,7 +42,7 @@ Partial Public NotInheritable Class ConfigurationForm2
 
             DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143408165), AppHelper.GetLookUpValueOrNull(BE_FiscaleCodicePaese, False), RegistryValueKind.String)
 
-            DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143417278), CHK_matcliINDIRIZZO_FATTURAZIONE.Checked, RegistryValueKind.DWord)
+            DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143417278), FirstCheck.Checked, RegistryValueKind.DWord)
 
             DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143971472), GetEnableCheck.Checked, RegistryValueKind.DWord)
 
@@ -118,9 +118,9 @@ Partial Public NotInheritable Class ConfigurationForm2
             End Try
 
             ' These three grids have no inner Try, so an exception here skips the grids after it.
-            GV_Mittente.CloseEditor()
-            If GV_Mittente.UpdateCurrentRow Then
-                valori = GridHelper.JoinAllRowValues(GV_Mittente, CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1144028248))
+            SecondGridView.CloseEditor()
+            If SecondGridView.UpdateCurrentRow Then
+                valori = GridHelper.JoinAllRowValues(SecondGridView, CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1144028248))
                 DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143416517), valori, RegistryValueKind.String)
             End If
 
@@ -130,9 +130,9 @@ Partial Public NotInheritable Class ConfigurationForm2
                 DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143428137), valori, RegistryValueKind.String)
             End If
 
-            GV_Vettore.CloseEditor()
-            If GV_Vettore.UpdateCurrentRow Then
-                valori = GridHelper.JoinAllRowValues(GV_Vettore, CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1144028248))
+            FourthGridView.CloseEditor()
+            If FourthGridView.UpdateCurrentRow Then
+                valori = GridHelper.JoinAllRowValues(FourthGridView, CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1144028248))
                 DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143408099), valori, RegistryValueKind.String)
             End If
 
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class ConfigurationForm2
             GridHelper.RestoreLookUpValue(GetModeLookUp, CallerVerifier.GetString2(-1143408135))
             GridHelper.RestoreLookUpValue(BE_FiscaleCodicePaese, CallerVerifier.GetString2(-1143408165))
 
-            CHK_matcliINDIRIZZO_FATTURAZIONE.Checked = DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143417278), False)
+            FirstCheck.Checked = DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143417278), False)
 
             GetEnableCheck.Checked = DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143971472), False)
 
@@ -218,11 +218,11 @@ Partial Public NotInheritable Class ConfigurationForm2
 
             ' The grids must be bound before SetupValueLookUps runs, because it sets ColumnEdit on
             ' columns that exist only once a data source is assigned.
-            BindValuesToGrid(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143416517), String.Empty), GV_Mittente)
+            BindValuesToGrid(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143416517), String.Empty), SecondGridView)
 
             BindValuesToGrid(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143428137), String.Empty), ThirdGridView)
 
-            BindValuesToGrid(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143408099), String.Empty), GV_Vettore)
+            BindValuesToGrid(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143408099), String.Empty), FourthGridView)
 
             SetupValueLookUps()
 
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class ConfigurationForm2
 
                 ' The column exists only after BindValuesToGrid has run. If it is missing, the
                 ' exception is swallowed silently.
-                Me.GV_Mittente.Columns(CallerVerifier.GetString2(-1144099841)).ColumnEdit = _listLookUpItem
+                Me.SecondGridView.Columns(CallerVerifier.GetString2(-1144099841)).ColumnEdit = _listLookUpItem
             End If
 
             If Not ThirdGrid.RepositoryItems.Contains(_lookUpRepository2) Then
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class ConfigurationForm2
 
                 FourthGrid.RepositoryItems.Add(_lookUpRepository3)
 
-                Me.GV_Vettore.Columns(CallerVerifier.GetString2(-1144099841)).ColumnEdit = _lookUpRepository3
+                Me.FourthGridView.Columns(CallerVerifier.GetString2(-1144099841)).ColumnEdit = _lookUpRepository3
             End If
         Catch
 

@@ -7,21 +7,21 @@ Partial Class ConfigurationForm3
     Friend WithEvents _labelFilterLimit As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelFilterSort As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _comboSort As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _checkSortDescending As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit01 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _spinCount As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _labelCount As Label
     Friend WithEvents _labelRowCount As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memoDescription As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _lookUpLanguage As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetOwnerLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelLanguage As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _checkNotify As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _labelTheme As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpTheme As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SecondOwnerLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _tabPageOptions As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _checkOptionOne As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _checkOptionTwo As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _checkOptionThree As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _lookUpFormat As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit03 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelFormat As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _buttonBrowse As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupPaths As DevExpress.XtraEditors.GroupControl

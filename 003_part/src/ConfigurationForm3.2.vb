@@ -52,21 +52,21 @@ Partial Public NotInheritable Class ConfigurationForm3
         Me._labelFilterLimit = New DevExpress.XtraEditors.LabelControl()
         Me._labelFilterSort = New DevExpress.XtraEditors.LabelControl()
         Me._comboSort = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me._checkSortDescending = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit01 = New DevExpress.XtraEditors.CheckEdit()
         Me._spinCount = New DevExpress.XtraEditors.SpinEdit()
         Me._labelCount = New Label()
         Me._labelRowCount = New DevExpress.XtraEditors.LabelControl()
         Me._memoDescription = New DevExpress.XtraEditors.MemoEdit()
-        Me._lookUpLanguage = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetOwnerLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelLanguage = New DevExpress.XtraEditors.LabelControl()
         Me._checkNotify = New DevExpress.XtraEditors.CheckEdit()
         Me._labelTheme = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpTheme = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SecondOwnerLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._tabPageOptions = New DevExpress.XtraTab.XtraTabPage()
         Me._checkOptionOne = New DevExpress.XtraEditors.CheckEdit()
         Me._checkOptionTwo = New DevExpress.XtraEditors.CheckEdit()
         Me._checkOptionThree = New DevExpress.XtraEditors.CheckEdit()
-        Me._lookUpFormat = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit03 = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelFormat = New DevExpress.XtraEditors.LabelControl()
         Me._buttonBrowse = New DevExpress.XtraEditors.SimpleButton()
         Me._groupPaths = New DevExpress.XtraEditors.GroupControl()
@@ -223,8 +223,8 @@ Partial Public NotInheritable Class ConfigurationForm3
         Me._labelCode = New DevExpress.XtraEditors.LabelControl()
         Me._labelDate = New DevExpress.XtraEditors.LabelControl()
         Me._labelOwner = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpCategory = New DevExpress.XtraEditors.LookUpEdit()
-        Me._lookUpType = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit01 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit02 = New DevExpress.XtraEditors.LookUpEdit()
         Me._lookUpSubtype = New DevExpress.XtraEditors.LookUpEdit()
         Me._lookUpStatus = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelAmount = New DevExpress.XtraEditors.LabelControl()
@@ -349,20 +349,20 @@ Partial Public NotInheritable Class ConfigurationForm3
         Me._labelFilterLimit.Name = "_labelFilterLimit"
         Me._labelFilterSort.Name = "_labelFilterSort"
         Me._comboSort.Name = "_comboSort"
-        Me._checkSortDescending.Name = "_checkSortDescending"
+        Me.GetCheckEdit01.Name = "_checkSortDescending"
         Me._spinCount.Name = "_spinCount"
         Me._labelCount.Name = "_labelCount"
         Me._labelRowCount.Name = "_labelRowCount"
         Me._memoDescription.Name = "_memoDescription"
-        Me._lookUpLanguage.Name = "_lookUpLanguage"
+        Me.GetOwnerLookUp.Name = "_lookUpLanguage"
         Me._labelLanguage.Name = "_labelLanguage"
         Me._checkNotify.Name = "_checkNotify"
         Me._labelTheme.Name = "_labelTheme"
-        Me._lookUpTheme.Name = "_lookUpTheme"
+        Me.SecondOwnerLookUp.Name = "_lookUpTheme"
         Me._checkOptionOne.Name = "_checkOptionOne"
         Me._checkOptionTwo.Name = "_checkOptionTwo"
         Me._checkOptionThree.Name = "_checkOptionThree"
-        Me._lookUpFormat.Name = "_lookUpFormat"
+        Me.GetLookUpEdit03.Name = "_lookUpFormat"
         Me._labelFormat.Name = "_labelFormat"
         Me._buttonBrowse.Name = "_buttonBrowse"
         Me._groupPaths.Name = "_groupPaths"
@@ -476,8 +476,8 @@ Partial Public NotInheritable Class ConfigurationForm3
         Me._labelCode.Name = "_labelCode"
         Me._labelDate.Name = "_labelDate"
         Me._labelOwner.Name = "_labelOwner"
-        Me._lookUpCategory.Name = "_lookUpCategory"
-        Me._lookUpType.Name = "_lookUpType"
+        Me.GetLookUpEdit01.Name = "_lookUpCategory"
+        Me.GetLookUpEdit02.Name = "_lookUpType"
         Me._lookUpSubtype.Name = "_lookUpSubtype"
         Me._lookUpStatus.Name = "_lookUpStatus"
         Me._labelAmount.Name = "_labelAmount"
@@ -557,9 +557,9 @@ Partial Public NotInheritable Class ConfigurationForm3
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._groupFilterOptions, Me._buttonReset, Me._textFilterLimit, Me._labelFilterLimit, Me._labelFilterSort, Me._comboSort, _
-            Me._checkSortDescending, Me._spinCount, Me._labelCount, Me._labelRowCount, Me._memoDescription, Me._lookUpLanguage, _
-            Me._labelLanguage, Me._checkNotify, Me._labelTheme, Me._lookUpTheme, Me._checkOptionOne, Me._checkOptionTwo, _
-            Me._checkOptionThree, Me._lookUpFormat, Me._labelFormat, Me._buttonBrowse, Me._groupPaths, Me._checkOptionFour, _
+            Me.GetCheckEdit01, Me._spinCount, Me._labelCount, Me._labelRowCount, Me._memoDescription, Me.GetOwnerLookUp, _
+            Me._labelLanguage, Me._checkNotify, Me._labelTheme, Me.SecondOwnerLookUp, Me._checkOptionOne, Me._checkOptionTwo, _
+            Me._checkOptionThree, Me.GetLookUpEdit03, Me._labelFormat, Me._buttonBrowse, Me._groupPaths, Me._checkOptionFour, _
             Me._checkOptionFive, Me._checkOptionSix, Me._checkOptionSeven, Me._checkOptionEight, Me._checkOptionNine, Me._labelPathHint, _
             Me._checkOptionTen, Me._labelPathLabel, Me._textHost, Me._textPort, Me._textUser, Me._textPassword, _
             Me._textDatabase, Me._textTimeout, Me._textRetryCount, Me._comboFormat, Me._comboEncoding, Me._comboUnit, _
@@ -578,7 +578,7 @@ Partial Public NotInheritable Class ConfigurationForm3
             Me.FilterSourceLookUp, Me.FilterSourceLabel, Me.SearchLabel, Me.ItemSearchLookUp, Me.ThirdGroup, Me.ThirdCheckBox, _
             Me.ThirdToggle, Me.ConfirmButton, Me.SearchTextEdit, Me.SearchTextLabel, Me.SearchCheckBox, Me.SearchOptionCheckBox, _
             Me.SearchGroup, Me._labelTitle, Me._textTitle, Me._labelName, Me._labelCode, Me._labelDate, _
-            Me._labelOwner, Me._lookUpCategory, Me._lookUpType, Me._lookUpSubtype, Me._lookUpStatus, Me._labelAmount, _
+            Me._labelOwner, Me.GetLookUpEdit01, Me.GetLookUpEdit02, Me._lookUpSubtype, Me._lookUpStatus, Me._labelAmount, _
             Me._textAmount, Me._labelReference, Me._textReference, Me._checkActive, Me._checkArchived, Me._textNotes, _
             Me._labelNotes, Me._labelPriority, Me._lookUpPriority, Me._labelContact, Me._lookUpContact, Me._groupGeneral, _
             Me._groupDetails, Me._lookUpOwnerGroup, Me._labelOwnerGroup, Me._checkEnableAlerts, Me._groupAlerts, Me._lookUpAlertLevel, _

@@ -52,17 +52,17 @@ Partial Public NotInheritable Class ConfigurationForm3
             GridHelper.BindSearchLookUpFromDatabase(ItemSearchLookUp, ItemSearchLookUp.Properties.View, ItemSearchLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144347577), String.Empty, True, True)
 
             ' Each combo gets its own call, so each receives a separate list of printer names.
-            GridHelper.FillComboBoxItems(GetComboBoxEdit01, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textDatabase, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
 
 
-            GridHelper.FillComboBoxItems(GetComboBoxEdit08, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit07, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit06, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textAlias, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textLocation, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textComment, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
 
-            GridHelper.FillComboBoxItems(GetComboBoxEdit05, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit04, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit03, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit02, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textUrl, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textKey, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textToken, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
+            GridHelper.FillComboBoxItems(_textSecret, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
             GetLookUpEdit01.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353755)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353439)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353528)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353213)) & CallerVerifier.GetString2(-1144185672)
             GridHelper.BindLookUpFromFile(GetLookUpEdit01, GetLookUpEdit01.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
             GetLookUpEdit02.Tag = CallerVerifier.GetString2(-1143398665) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143398406), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1143398449)
@@ -75,8 +75,8 @@ Partial Public NotInheritable Class ConfigurationForm3
             SecondOwnerLookUp.Tag = CallerVerifier.GetString2(-1143352783) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
             GridHelper.BindLookUpFromFile(SecondOwnerLookUp, SecondOwnerLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
 
-            GetStatusLookUp.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902446)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902473)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902624)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902197)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetStatusLookUp, GetStatusLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            _lookUpSubtype.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902446)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902473)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902624)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902197)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(_lookUpSubtype, _lookUpSubtype.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
 
         Catch ex As Exception
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class ConfigurationForm3
             FilterLookUp.EditValue = DBNull.Value
 
             GetLookUpEdit01.EditValue = 0
-            GetCheckEdit05.Checked = False
+            _checkNotify.Checked = False
             GetLookUpEdit02.EditValue = DBNull.Value
             SearchCheckBox.Checked = False
             ThirdToggle.Checked = False
@@ -120,61 +120,61 @@ Partial Public NotInheritable Class ConfigurationForm3
             SearchTextEdit.Text = String.Empty
             SearchOptionCheckBox.Checked = False
 
-            GetComboBoxEdit01.EditValue = String.Empty
-            GetTextEdit01.EditValue = String.Empty
+            _textDatabase.EditValue = String.Empty
+            _textTimeout.EditValue = String.Empty
             GetCheckEdit01.Checked = False
             ' The spin starts at 1, the smallest value used with the check in ValidateInput.
-            GetSpinEdit01.EditValue = 1
+            _spinCount.EditValue = 1
 
 
-            GetTextEdit19.EditValue = String.Empty
-            GetTextEdit16.EditValue = String.Empty
-            GetTextEdit14.EditValue = String.Empty
-            GetTextEdit12.EditValue = String.Empty
-            GetTextEdit11.EditValue = String.Empty
-            GetTextEdit10.EditValue = String.Empty
-            GetTextEdit09.EditValue = String.Empty
-            GetComboBoxEdit08.EditValue = String.Empty
-            GetComboBoxEdit07.EditValue = String.Empty
-            GetComboBoxEdit06.EditValue = String.Empty
-            GetComboBoxEdit05.EditValue = String.Empty
-            GetComboBoxEdit04.EditValue = String.Empty
-            GetComboBoxEdit03.EditValue = String.Empty
-            GetComboBoxEdit02.EditValue = String.Empty
+            _textRetryCount.EditValue = String.Empty
+            _textSubject.EditValue = String.Empty
+            _textTemplate.EditValue = String.Empty
+            _textEmail.EditValue = String.Empty
+            _textSender.EditValue = String.Empty
+            _textReplyTo.EditValue = String.Empty
+            _textServer.EditValue = String.Empty
+            _textAlias.EditValue = String.Empty
+            _textLocation.EditValue = String.Empty
+            _textComment.EditValue = String.Empty
+            _textUrl.EditValue = String.Empty
+            _textKey.EditValue = String.Empty
+            _textToken.EditValue = String.Empty
+            _textSecret.EditValue = String.Empty
 
 
 
-            GetTextEdit22.EditValue = String.Empty
-            GetTextEdit21.EditValue = String.Empty
-            GetTextEdit20.EditValue = String.Empty
-            GetTextEdit18.EditValue = String.Empty
-            GetTextEdit17.EditValue = String.Empty
-            GetTextEdit15.EditValue = String.Empty
-            GetTextEdit13.EditValue = String.Empty
-            GetCheckEdit12.Checked = False
-            GetCheckEdit11.Checked = False
-            GetCheckEdit10.Checked = False
-            GetCheckEdit09.Checked = False
-            GetCheckEdit08.Checked = False
-            GetCheckEdit07.Checked = False
-            GetCheckEdit06.Checked = False
+            _textFilterLimit.EditValue = String.Empty
+            RangeStartEdit.EditValue = String.Empty
+            _textHost.EditValue = String.Empty
+            _textPort.EditValue = String.Empty
+            RangeEndEdit.EditValue = String.Empty
+            _textUser.EditValue = String.Empty
+            _textPassword.EditValue = String.Empty
+            _checkOptionOne.Checked = False
+            _checkOptionTwo.Checked = False
+            _checkOptionThree.Checked = False
+            _checkOptionFour.Checked = False
+            _checkOptionFive.Checked = False
+            _checkOptionSix.Checked = False
+            _checkOptionSeven.Checked = False
 
-            GetTextEdit08.EditValue = String.Empty
-            GetTextEdit07.EditValue = String.Empty
-            GetTextEdit06.EditValue = String.Empty
-            GetTextEdit05.EditValue = String.Empty
-            GetTextEdit04.EditValue = String.Empty
-            GetTextEdit03.EditValue = String.Empty
+            _textTitle.EditValue = String.Empty
+            _textAmount.EditValue = String.Empty
+            _textReference.EditValue = String.Empty
+            _textNotes.EditValue = String.Empty
+            _textFilterSearch.EditValue = String.Empty
+            _dateEdit.EditValue = String.Empty
             GetTextEdit02.EditValue = String.Empty
 
 
-            GetCheckEdit04.Checked = False
-            GetCheckEdit03.Checked = False
+            _checkOptionEight.Checked = False
+            _checkOptionNine.Checked = False
             GetLookUpEdit03.EditValue = 0
             GetTextEdit23.Text = String.Empty
-            GetCheckEdit02.Checked = False
-            GetLockCheck.Checked = False
-            GetActiveCheck.Checked = False
+            _checkOptionTen.Checked = False
+            ActiveCheckBox.Checked = False
+            _activeCheck.Checked = False
 
             ' Called after the checkboxes above are cleared. FilterCheckBox itself is not reset
             ' here, so the enabled state follows whatever value it currently holds.
@@ -254,13 +254,13 @@ Partial Public NotInheritable Class ConfigurationForm3
             _elapsedSeconds = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
 
             If _elapsedSeconds > 0 Then
-                GetRefreshButton.Visible = True
-                GetExportButton.Visible = True
-                GetImportButton.Visible = True
+                _buttonReset.Visible = True
+                _buttonBrowse.Visible = True
+                _buttonSave.Visible = True
             Else
-                GetRefreshButton.Visible = False
-                GetExportButton.Visible = False
-                GetImportButton.Visible = False
+                _buttonReset.Visible = False
+                _buttonBrowse.Visible = False
+                _buttonSave.Visible = False
             End If
 
         Catch ex As Exception
@@ -275,19 +275,19 @@ Partial Public NotInheritable Class ConfigurationForm3
     ''' </summary>
     Private Function FirstEmptyFieldIndex() As Byte
         Try
-            If GetTextEdit19.Text.Length = 0 Then
+            If _textRetryCount.Text.Length = 0 Then
                 Return 0
-            ElseIf GetTextEdit16.Text.Length = 0 Then
+            ElseIf _textSubject.Text.Length = 0 Then
                 Return 1
-            ElseIf GetTextEdit14.Text.Length = 0 Then
+            ElseIf _textTemplate.Text.Length = 0 Then
                 Return 2
-            ElseIf GetTextEdit12.Text.Length = 0 Then
+            ElseIf _textEmail.Text.Length = 0 Then
                 Return 3
-            ElseIf GetTextEdit11.Text.Length = 0 Then
+            ElseIf _textSender.Text.Length = 0 Then
                 Return 4
-            ElseIf GetTextEdit10.Text.Length = 0 Then
+            ElseIf _textReplyTo.Text.Length = 0 Then
                 Return 5
-            ElseIf GetTextEdit09.Text.Length = 0 Then
+            ElseIf _textServer.Text.Length = 0 Then
                 Return 6
             Else
                 Return 7
@@ -314,11 +314,11 @@ Partial Public NotInheritable Class ConfigurationForm3
                 Return False
             ElseIf Not AppHelper.ValidateRequiredTextBox(PathTextEdit, CallerVerifier.GetString2(-1143402613)) Then
                 Return False
-            ElseIf GetCheckEdit01.Checked And GetSpinEdit01.EditValue > FirstEmptyFieldIndex() Then
-                XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143351472)), GetSpinEdit01.EditValue), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ElseIf GetCheckEdit01.Checked And _spinCount.EditValue > FirstEmptyFieldIndex() Then
+                XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143351472)), _spinCount.EditValue), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             ElseIf SearchOptionCheckBox.Checked = True And
-               GetTextEdit01.Text.Length = 0 Then
+               _textTimeout.Text.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143351157)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             Else

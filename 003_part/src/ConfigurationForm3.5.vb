@@ -181,7 +181,7 @@ Partial Public NotInheritable Class ConfigurationForm3
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1143349380)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
-            If Not AttachmentsCheck.Checked Then
+            If Not _checkActive.Checked Then
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1143365445)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -236,9 +236,9 @@ Partial Public NotInheritable Class ConfigurationForm3
         ' enables only this option's group.
         If GetCheckEdit01.Checked Then
             SearchOptionCheckBox.Checked = False
-            GetGroupControl01.Enabled = True
+            _groupFilterOptions.Enabled = True
         Else
-            GetGroupControl01.Enabled = False
+            _groupFilterOptions.Enabled = False
         End If
     End Sub
     Private Sub ApplyOptionState(sender As Object, e As EventArgs)
@@ -266,25 +266,25 @@ Partial Public NotInheritable Class ConfigurationForm3
         End Try
     End Sub
     Private Sub TrimNameText(sender As Object, e As EventArgs)
-        GetTextEdit22.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit22.Text)
+        _textFilterLimit.Text = AppHelper.BrowseForFolderUntilValid(_textFilterLimit.Text)
     End Sub
     Private Sub TrimCodeText(sender As Object, e As EventArgs)
-        CodeTextEdit.Text = AppHelper.BrowseForFolderUntilValid(CodeTextEdit.Text)
+        _codeEdit.Text = AppHelper.BrowseForFolderUntilValid(_codeEdit.Text)
     End Sub
     Private Sub TrimAddressText(sender As Object, e As EventArgs)
-        GetTextEdit20.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit20.Text)
+        _textHost.Text = AppHelper.BrowseForFolderUntilValid(_textHost.Text)
     End Sub
     Private Sub TrimPhoneText(sender As Object, e As EventArgs)
-        GetTextEdit18.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit18.Text)
+        _textPort.Text = AppHelper.BrowseForFolderUntilValid(_textPort.Text)
     End Sub
     Private Sub TrimEmailText(sender As Object, e As EventArgs)
-        EmailTextEdit.Text = AppHelper.BrowseForFolderUntilValid(EmailTextEdit.Text)
+        _textRegion.Text = AppHelper.BrowseForFolderUntilValid(_textRegion.Text)
     End Sub
     Private Sub TrimCityText(sender As Object, e As EventArgs)
-        GetTextEdit15.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit15.Text)
+        _textUser.Text = AppHelper.BrowseForFolderUntilValid(_textUser.Text)
     End Sub
     Private Sub TrimZipText(sender As Object, e As EventArgs)
-        GetTextEdit13.Text = AppHelper.BrowseForFolderUntilValid(GetTextEdit13.Text)
+        _textPassword.Text = AppHelper.BrowseForFolderUntilValid(_textPassword.Text)
     End Sub
     Private Sub ShowAboutMessage(sender As Object, e As EventArgs)
         Dim msg As String = Translate(CallerVerifier.GetString2(-1143365101)) & CallerVerifier.GetString2(-1144108132)
@@ -308,22 +308,22 @@ Partial Public NotInheritable Class ConfigurationForm3
         End Try
     End Sub
     Private Sub ClearNameText(sender As Object, e As EventArgs)
-        GetCommentEdit.Text = AppHelper.BrowseForExistingFile(GetCommentEdit.Text, False, String.Empty)
+        _commentEdit.Text = AppHelper.BrowseForExistingFile(_commentEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearCodeText(sender As Object, e As EventArgs)
         GetDateEdit.Text = AppHelper.BrowseForExistingFile(GetDateEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearAddressText(sender As Object, e As EventArgs)
-        GetSizeEdit.Text = AppHelper.BrowseForExistingFile(GetSizeEdit.Text, False, String.Empty)
+        _sizeEdit.Text = AppHelper.BrowseForExistingFile(_sizeEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearPhoneText(sender As Object, e As EventArgs)
-        GetPathEdit.Text = AppHelper.BrowseForExistingFile(GetPathEdit.Text, False, String.Empty)
+        _pathEdit.Text = AppHelper.BrowseForExistingFile(_pathEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearEmailText(sender As Object, e As EventArgs)
-        GetDescriptionEdit.Text = AppHelper.BrowseForExistingFile(GetDescriptionEdit.Text, False, String.Empty)
+        _descriptionEdit.Text = AppHelper.BrowseForExistingFile(_descriptionEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearCityText(sender As Object, e As EventArgs)
-        GetCodeEdit.Text = AppHelper.BrowseForExistingFile(GetCodeEdit.Text, False, String.Empty)
+        _textCustom.Text = AppHelper.BrowseForExistingFile(_textCustom.Text, False, String.Empty)
     End Sub
     Private Sub OpenPreviewWindow(sender As Object, e As EventArgs)
         Try
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class ConfigurationForm3
         AppHelper.OpenDirectoryOfFile(SearchTextEdit.Text)
     End Sub
     Private Sub ClearLastEditorText(sender As Object, e As EventArgs)
-        GetNameEdit.Text = AppHelper.BrowseForExistingFile(GetNameEdit.Text, False, String.Empty)
+        _nameEdit.Text = AppHelper.BrowseForExistingFile(_nameEdit.Text, False, String.Empty)
     End Sub
     Private Sub OpenPickerForm(sender As Object, e As EventArgs)
         Try

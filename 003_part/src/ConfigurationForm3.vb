@@ -42,8 +42,8 @@ Partial Public NotInheritable Class ConfigurationForm3
     Friend WithEvents _labelCode As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelDate As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelOwner As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpCategory As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _lookUpType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit01 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit02 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpSubtype As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpStatus As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelAmount As DevExpress.XtraEditors.LabelControl

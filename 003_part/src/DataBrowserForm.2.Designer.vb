@@ -2,7 +2,7 @@ Partial Public NotInheritable Class DataBrowserForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents _tabPage4 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents _memoEdit3 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetFourthMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _memoEdit4 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _simpleButton3 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _labelControl7 As DevExpress.XtraEditors.LabelControl
@@ -36,24 +36,24 @@ Partial Public NotInheritable Class DataBrowserForm
     Friend WithEvents _labelControl20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _simpleButton7 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _comboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents _firstLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ServiceCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelControl21 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelControl22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit10 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl23 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memoEdit5 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents _secondLookUpEdit As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _checkEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetSecondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondCheckEdit As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _checkEdit5 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _labelControl24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _thirdLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetThirdLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _checkEdit6 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _textEdit11 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl25 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memoEdit6 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _tabPage5 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _simpleButton8 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstSearchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GetFirstSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _firstGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _simpleButton9 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _labelControl26 As DevExpress.XtraEditors.LabelControl

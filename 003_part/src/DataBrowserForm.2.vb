@@ -8,7 +8,7 @@ Partial Public NotInheritable Class DataBrowserForm
     Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StartTimeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents StartDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PreviousButton As DevExpress.XtraEditors.SimpleButton
@@ -99,7 +99,7 @@ Partial Public NotInheritable Class DataBrowserForm
                 Me.Close()
             End If
             If Not MainMenuHelper.IsFeatureAllowed(8, CallerVerifier.GetString2(-1144247524)) Then
-                FeatureBarItem.Visibility = BarItemVisibility.Never
+                SeptenaryBarButton.Visibility = BarItemVisibility.Never
                 If IsCompactMode Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(8) & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     _boolFlag5 = True
@@ -139,9 +139,9 @@ Partial Public NotInheritable Class DataBrowserForm
             RecordSource = SqlClauseBuilder.BuildArrayValueList(RecordKey, _reportOptions.ColumnNames, True)
             If IsCompactMode Then
                 Me.Text = CallerVerifier.GetString2(-1144464016)
-                TitleBarItem.Caption = CallerVerifier.GetString2(-1144025067)
+                _thirdBarButtonItem.Caption = CallerVerifier.GetString2(-1144025067)
             Else
-                TitleBarItem.Caption = CallerVerifier.GetString2(-1144025067)
+                _thirdBarButtonItem.Caption = CallerVerifier.GetString2(-1144025067)
                 ' A record is only shown on load when not in compact mode.
                 ShowRecord(_currentId)
             End If
@@ -186,11 +186,11 @@ Partial Public NotInheritable Class DataBrowserForm
     Private Sub UpdateCounters()
         Try
             If _gridView Is Nothing Then
-                RecordCountBarItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246595)
+                SenaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246595)
                 StatusStaticItemTwo.Caption = CallerVerifier.GetString2(-1144099316)
             Else
                 ' The grid's row count fills the format placeholder.
-                RecordCountBarItem.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246646), _gridView.RowCount)
+                SenaryBarButton.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246646), _gridView.RowCount)
                 ' Converts the zero-based row handle to a one-based position, for example handle 0
                 ' shows "1".
                 StatusStaticItemTwo.Caption = (_gridView.FocusedRowHandle + 1).ToString()

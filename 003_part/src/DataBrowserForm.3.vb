@@ -31,7 +31,7 @@ Partial Class DataBrowserForm
             TypeComboBox.Text = String.Empty
             StatusComboBox.Text = String.Empty
             GetFirstComboBox.Text = String.Empty
-            TransmissionFailureCheckEdit.Checked = False
+            _checkEdit5.Checked = False
             TertiaryCheckEdit.Checked = False
             ' Service type and periodicity reset to 1 instead of empty, so a cleared form still
             ' passes lookup validation in SaveToJson.
@@ -46,13 +46,13 @@ Partial Class DataBrowserForm
             GetSecondLookUp.EditValue = DBNull.Value
             GetThirdLookUp.EditValue = DBNull.Value
             GetSecondCheckEdit.Checked = False
-            EntryCompletionCheckEdit.Checked = False
-            GetThirdCheckEdit.Checked = False
+            _checkEdit6.Checked = False
+            QuaternaryCheckEdit.Checked = False
             ' Zero rather than DBNull, because SaveToJson converts this value with CDec, which
             ' fails on DBNull.
             GetNinthTextEdit.EditValue = 0.0
-            GetThirdMemo.Text = String.Empty
-            GetTenthTextEdit.Text = String.Empty
+            _memoEdit4.Text = String.Empty
+            _textEdit2.Text = String.Empty
             GetFourthMemo.Text = String.Empty
             GetFirstSearchLookUp.EditValue = DBNull.Value
             ItemSearchEdit.EditValue = DBNull.Value
@@ -60,7 +60,7 @@ Partial Class DataBrowserForm
             GetTwelfthTextEdit.Text = String.Empty
             ' DateTime.MinValue stands for "no issue date or time"; SaveToJson writes these values
             ' into the JSON unchanged.
-            IssueDateEdit.DateTime = DateTime.MinValue
+            _dateEdit3.DateTime = DateTime.MinValue
             StartTimeEdit.Time = DateTime.MinValue
             CommentEdit.Text = String.Empty
             ' The flag is cleared after every field is reset, so the title refreshed next shows
@@ -202,7 +202,7 @@ Partial Class DataBrowserForm
             SecondaryDateEdit.DateTime = transData.fromAgreedPeriodDate
             PrimaryDateEdit.DateTime = transData.toAgreedPeriodDate
             QuinaryLookUp.EditValue = transData.periodicity
-            TransmissionFailureCheckEdit.Checked = transData.transmissionFailure
+            _checkEdit5.Checked = transData.transmissionFailure
             TertiaryCheckEdit.Checked = transData.foreignVehicle
             GetFirstComboBox.Text = transData.vehicleCategory
             PrimaryMemoEdit.Text = transData.comments
@@ -210,19 +210,19 @@ Partial Class DataBrowserForm
             GetSecondLookUp.EditValue = transData.invoiceKind
             GetThirdLookUp.EditValue = transData.reasonNonIssueType
             GetNinthTextEdit.EditValue = transData.amount
-            GetThirdMemo.Text = transData.providedServiceCategoryOther
+            _memoEdit4.Text = transData.providedServiceCategoryOther
             GetSecondCheckEdit.Checked = transData.nonIssueInvoice
-            EntryCompletionCheckEdit.Checked = transData.entryCompletion
-            GetThirdCheckEdit.Checked = transData.isDiffVehReturnLocation
-            GetTenthTextEdit.Text = transData.vehicleReturnLocation
+            _checkEdit6.Checked = transData.entryCompletion
+            QuaternaryCheckEdit.Checked = transData.isDiffVehReturnLocation
+            _textEdit2.Text = transData.vehicleReturnLocation
             GetFourthMemo.Text = transData.commentsUpdate
             ItemSearchEdit.EditValue = transData.TimId2
             NameEdit.Text = transData.correlateId2
-            CorrelationIdEdit.Text = transData.correlateIdFIM
+            _textEdit3.Text = transData.correlateIdFIM
             CommentEdit.Text = transData.QrCode
             GetEleventhTextEdit.Text = transData.FIMNumber
             GetTwelfthTextEdit.Text = transData.FIMAA
-            IssueDateEdit.DateTime = transData.FIMIssueDate
+            _dateEdit3.DateTime = transData.FIMIssueDate
             StartTimeEdit.EditValue = transData.FIMIssueTime
             CategoryLookUp.EditValue = transData.MovementPurpose
         Catch ex As Exception
@@ -242,7 +242,7 @@ Partial Class DataBrowserForm
             transData.fromAgreedPeriodDate = SecondaryDateEdit.DateTime.Date
             transData.toAgreedPeriodDate = PrimaryDateEdit.DateTime.Date
             If GridHelper.ValidateLookUpEdit(QuinaryLookUp, String.Empty, False, False) Then transData.periodicity = CInt(QuinaryLookUp.EditValue)
-            transData.transmissionFailure = TransmissionFailureCheckEdit.Checked
+            transData.transmissionFailure = _checkEdit5.Checked
             transData.foreignVehicle = TertiaryCheckEdit.Checked
             transData.vehicleCategory = GetFirstComboBox.Text
             transData.comments = PrimaryMemoEdit.Text
@@ -252,21 +252,21 @@ Partial Class DataBrowserForm
             ' Throws if EditValue is Nothing or DBNull; the Catch then leaves SecondaryMemoEdit
             ' with its previous JSON.
             transData.amount = CDec(GetNinthTextEdit.EditValue)
-            transData.providedServiceCategoryOther = GetThirdMemo.Text
+            transData.providedServiceCategoryOther = _memoEdit4.Text
             transData.nonIssueInvoice = GetSecondCheckEdit.Checked
-            transData.entryCompletion = EntryCompletionCheckEdit.Checked
-            transData.isDiffVehReturnLocation = GetThirdCheckEdit.Checked
-            transData.vehicleReturnLocation = GetTenthTextEdit.Text
+            transData.entryCompletion = _checkEdit6.Checked
+            transData.isDiffVehReturnLocation = QuaternaryCheckEdit.Checked
+            transData.vehicleReturnLocation = _textEdit2.Text
             transData.commentsUpdate = GetFourthMemo.Text
             ' A boxed Integer unboxes to Integer?; any other value type throws
             ' InvalidCastException.
             If GridHelper.ValidateSearchLookUpEdit(ItemSearchEdit, String.Empty, False, False) Then transData.TimId2 = DirectCast(ItemSearchEdit.EditValue, Integer?)
             transData.correlateId2 = NameEdit.Text
-            transData.correlateIdFIM = CorrelationIdEdit.Text
+            transData.correlateIdFIM = _textEdit3.Text
             transData.QrCode = CommentEdit.Text
             transData.FIMNumber = GetEleventhTextEdit.Text
             transData.FIMAA = GetTwelfthTextEdit.Text
-            transData.FIMIssueDate = IssueDateEdit.DateTime
+            transData.FIMIssueDate = _dateEdit3.DateTime
             transData.FIMIssueTime = CDate(StartTimeEdit.EditValue)
             If GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False) Then transData.MovementPurpose = CInt(CategoryLookUp.EditValue)
             ' Written only when every step succeeded, so SecondaryMemoEdit never holds a

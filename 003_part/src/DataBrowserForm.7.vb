@@ -275,7 +275,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             Outcome = 1
                         ElseIf ImportMode = 3 Then
                             PrimaryLookUp.EditValue = 4
-                            ReferenceEdit.Text = ResultMessage
+                            _textEdit4.Text = ResultMessage
                             _isDirty = True
                             ReloadForm(Nothing, Nothing)
                             Outcome = 1

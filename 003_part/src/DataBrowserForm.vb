@@ -11,7 +11,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' them from the old one.
     ''' </summary>
     Friend WithEvents _barButtonItem13 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _lookUpEdit6 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetColorLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpEdit7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _searchLookUpEdit2 As DevExpress.XtraEditors.SearchLookUpEdit
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class DataBrowserForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me._tabPage4 = New DevExpress.XtraTab.XtraTabPage()
-        Me._memoEdit3 = New DevExpress.XtraEditors.MemoEdit()
+        Me.GetFourthMemo = New DevExpress.XtraEditors.MemoEdit()
         Me._memoEdit4 = New DevExpress.XtraEditors.MemoEdit()
         Me._simpleButton3 = New DevExpress.XtraEditors.SimpleButton()
         Me._labelControl7 = New DevExpress.XtraEditors.LabelControl()
@@ -169,24 +169,24 @@ Partial Public NotInheritable Class DataBrowserForm
         Me._labelControl20 = New DevExpress.XtraEditors.LabelControl()
         Me._simpleButton7 = New DevExpress.XtraEditors.SimpleButton()
         Me._comboBoxEdit1 = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me._firstLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ServiceCategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelControl21 = New DevExpress.XtraEditors.LabelControl()
         Me._labelControl22 = New DevExpress.XtraEditors.LabelControl()
         Me._textEdit10 = New DevExpress.XtraEditors.TextEdit()
         Me._labelControl23 = New DevExpress.XtraEditors.LabelControl()
         Me._memoEdit5 = New DevExpress.XtraEditors.MemoEdit()
-        Me._secondLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me._checkEdit4 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetSecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSecondCheckEdit = New DevExpress.XtraEditors.CheckEdit()
         Me._checkEdit5 = New DevExpress.XtraEditors.CheckEdit()
         Me._labelControl24 = New DevExpress.XtraEditors.LabelControl()
-        Me._thirdLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetThirdLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._checkEdit6 = New DevExpress.XtraEditors.CheckEdit()
         Me._textEdit11 = New DevExpress.XtraEditors.TextEdit()
         Me._labelControl25 = New DevExpress.XtraEditors.LabelControl()
         Me._memoEdit6 = New DevExpress.XtraEditors.MemoEdit()
         Me._tabPage5 = New DevExpress.XtraTab.XtraTabPage()
         Me._simpleButton8 = New DevExpress.XtraEditors.SimpleButton()
-        Me._firstSearchLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.GetFirstSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me._firstGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._simpleButton9 = New DevExpress.XtraEditors.SimpleButton()
         Me._labelControl26 = New DevExpress.XtraEditors.LabelControl()
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class DataBrowserForm
         Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl30 = New DevExpress.XtraEditors.LabelControl()
         Me.StartTimeEdit = New DevExpress.XtraEditors.TimeEdit()
-        Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.StartDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FirstButton = New DevExpress.XtraEditors.SimpleButton()
         Me.PreviousButton = New DevExpress.XtraEditors.SimpleButton()
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class DataBrowserForm
         Me.TertiaryTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.QuaternaryTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me._barButtonItem13 = New DevExpress.XtraBars.BarButtonItem()
-        Me._lookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetColorLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._lookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
         Me._lookUpEdit8 = New DevExpress.XtraEditors.LookUpEdit()
         Me._searchLookUpEdit2 = New DevExpress.XtraEditors.SearchLookUpEdit()
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class DataBrowserForm
         Me.BottomDockControl.Manager = Me.MainBarManager
         Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me._tabPage4, Me._tabPage5, Me.PrimaryTabPage, Me.SecondaryTabPage, Me.TertiaryTabPage, Me.QuaternaryTabPage})
         Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GridContextMenuItem})
-        Me._memoEdit3.Name = "_memoEdit3"
+        Me.GetFourthMemo.Name = "_memoEdit3"
         Me._memoEdit4.Name = "_memoEdit4"
         Me._simpleButton3.Name = "_simpleButton3"
         Me._labelControl7.Name = "_labelControl7"
@@ -378,23 +378,23 @@ Partial Public NotInheritable Class DataBrowserForm
         Me._labelControl20.Name = "_labelControl20"
         Me._simpleButton7.Name = "_simpleButton7"
         Me._comboBoxEdit1.Name = "_comboBoxEdit1"
-        Me._firstLookUpEdit.Name = "_firstLookUpEdit"
+        Me.ServiceCategoryLookUp.Name = "_firstLookUpEdit"
         Me._labelControl21.Name = "_labelControl21"
         Me._labelControl22.Name = "_labelControl22"
         Me._textEdit10.Name = "_textEdit10"
         Me._labelControl23.Name = "_labelControl23"
         Me._memoEdit5.Name = "_memoEdit5"
-        Me._secondLookUpEdit.Name = "_secondLookUpEdit"
-        Me._checkEdit4.Name = "_checkEdit4"
+        Me.GetSecondLookUp.Name = "_secondLookUpEdit"
+        Me.GetSecondCheckEdit.Name = "_checkEdit4"
         Me._checkEdit5.Name = "_checkEdit5"
         Me._labelControl24.Name = "_labelControl24"
-        Me._thirdLookUpEdit.Name = "_thirdLookUpEdit"
+        Me.GetThirdLookUp.Name = "_thirdLookUpEdit"
         Me._checkEdit6.Name = "_checkEdit6"
         Me._textEdit11.Name = "_textEdit11"
         Me._labelControl25.Name = "_labelControl25"
         Me._memoEdit6.Name = "_memoEdit6"
         Me._simpleButton8.Name = "_simpleButton8"
-        Me._firstSearchLookUpEdit.Name = "_firstSearchLookUpEdit"
+        Me.GetFirstSearchLookUp.Name = "_firstSearchLookUpEdit"
         Me._simpleButton9.Name = "_simpleButton9"
         Me._labelControl26.Name = "_labelControl26"
         Me._groupControl4.Name = "_groupControl4"
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class DataBrowserForm
         Me.TitleLabel.Name = "TitleLabel"
         Me.LabelControl30.Name = "LabelControl30"
         Me.StartTimeEdit.Name = "StartTimeEdit"
-        Me.StartDateEdit.Name = "StartDateEdit"
+        Me.GetDateEdit.Name = "StartDateEdit"
         Me.StartDateLabel.Name = "StartDateLabel"
         Me.FirstButton.Name = "FirstButton"
         Me.PreviousButton.Name = "PreviousButton"
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class DataBrowserForm
         Me.SecondaryDateEdit.Name = "SecondaryDateEdit"
         Me.QuaternaryCheckEdit.Name = "QuaternaryCheckEdit"
         Me.SecondaryMemoEdit.Name = "SecondaryMemoEdit"
-        Me._lookUpEdit6.Name = "_lookUpEdit6"
+        Me.GetColorLookUp.Name = "_lookUpEdit6"
         Me._lookUpEdit7.Name = "_lookUpEdit7"
         Me._lookUpEdit8.Name = "_lookUpEdit8"
         Me._searchLookUpEdit2.Name = "_searchLookUpEdit2"
@@ -493,17 +493,17 @@ Partial Public NotInheritable Class DataBrowserForm
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._memoEdit3, Me._memoEdit4, Me._simpleButton3, Me._labelControl7, Me._simpleButton4, Me._labelControl8, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetFourthMemo, Me._memoEdit4, Me._simpleButton3, Me._labelControl7, Me._simpleButton4, Me._labelControl8, _
             Me._simpleButton5, Me._labelControl9, Me._labelControl10, Me._groupControl2, Me._labelControl11, Me._textEdit2, _
             Me._labelControl12, Me._textEdit3, Me._labelControl13, Me._textEdit4, Me._simpleButton6, Me._labelControl14, _
             Me._labelControl15, Me._labelControl16, Me._textEdit5, Me._textEdit6, Me._textEdit7, Me._textEdit8, _
             Me._labelControl17, Me._labelControl18, Me._textEdit9, Me._dateEdit3, Me._labelControl19, Me._groupControl3, _
-            Me._labelControl20, Me._simpleButton7, Me._comboBoxEdit1, Me._firstLookUpEdit, Me._labelControl21, Me._labelControl22, _
-            Me._textEdit10, Me._labelControl23, Me._memoEdit5, Me._secondLookUpEdit, Me._checkEdit4, Me._checkEdit5, _
-            Me._labelControl24, Me._thirdLookUpEdit, Me._checkEdit6, Me._textEdit11, Me._labelControl25, Me._memoEdit6, _
-            Me._simpleButton8, Me._firstSearchLookUpEdit, Me._simpleButton9, Me._labelControl26, Me._groupControl4, Me._labelControl27, _
+            Me._labelControl20, Me._simpleButton7, Me._comboBoxEdit1, Me.ServiceCategoryLookUp, Me._labelControl21, Me._labelControl22, _
+            Me._textEdit10, Me._labelControl23, Me._memoEdit5, Me.GetSecondLookUp, Me.GetSecondCheckEdit, Me._checkEdit5, _
+            Me._labelControl24, Me.GetThirdLookUp, Me._checkEdit6, Me._textEdit11, Me._labelControl25, Me._memoEdit6, _
+            Me._simpleButton8, Me.GetFirstSearchLookUp, Me._simpleButton9, Me._labelControl26, Me._groupControl4, Me._labelControl27, _
             Me._textEdit12, Me._labelControl28, Me._textEdit13, Me._labelControl29, Me.TitleLabel, Me.LabelControl30, _
-            Me.StartTimeEdit, Me.StartDateEdit, Me.StartDateLabel, Me.FirstButton, Me.PreviousButton, Me.NextButton, _
+            Me.StartTimeEdit, Me.GetDateEdit, Me.StartDateLabel, Me.FirstButton, Me.PreviousButton, Me.NextButton, _
             Me.LastButton, Me.CountLabel, Me.CategoryLookUp, Me.CategoryLabel, Me.SearchButton, Me.ClearButton, _
             Me.ItemSearchEdit, Me.ExportButton, Me.ExportLabel, Me.TotalLabel, Me.NameEdit, Me.SaveButton, _
             Me.DeleteButton, Me.RefreshButton, Me.NameLabel, Me.CodeEdit, Me.PrintButton, Me.CloseButton, _
@@ -516,7 +516,7 @@ Partial Public NotInheritable Class DataBrowserForm
             Me.SecondaryActionButton, Me.SecondaryLabel, Me.PrimaryTextEdit, Me.SecondaryLookUp, Me.MainGroupControl, Me.TertiaryLabel, _
             Me.TertiaryLookUp, Me.SystemLabel, Me.QuaternaryLookUp, Me.PrimaryCheckEdit, Me.TertiaryCheckEdit, Me.QuinaryLookUp, _
             Me.QuaternaryLabel, Me.PrimaryMemoEdit, Me.QuinaryLabel, Me.PrimaryDateEdit, Me.SenaryLabel, Me.SecondaryDateEdit, _
-            Me.QuaternaryCheckEdit, Me.SecondaryMemoEdit, Me._lookUpEdit6, Me._lookUpEdit7, Me._lookUpEdit8, Me._searchLookUpEdit2, _
+            Me.QuaternaryCheckEdit, Me.SecondaryMemoEdit, Me.GetColorLookUp, Me._lookUpEdit7, Me._lookUpEdit8, Me._searchLookUpEdit2, _
             Me.MainTabControl})
         Me.Controls.Add(layout)
         Me.Controls.Add(Me.TopDockControl)

@@ -1,27 +1,27 @@
 Partial NotInheritable Class DataEntryForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents regionLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents startDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetLookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDateEdit3 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents startDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents phoneTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents countryLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents printPreviewButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents emailTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetTextEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents emailLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents attachmentsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetXtraTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents attachButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents attachmentsLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents typeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents removeButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents typeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents statusLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents uploadButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents priorityLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents zipTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTextEdit5 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents exportPdfButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents cityTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPrimaryTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents cityLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents streetTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents streetLabel As DevExpress.XtraEditors.LabelControl
@@ -29,15 +29,15 @@ Partial NotInheritable Class DataEntryForm2
     Friend WithEvents houseNumberLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookupButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents lookupLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents provinceLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents detailsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetLookUpEdit6 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetXtraTabPage4 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents additionalTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents mainGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetGroupControl2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents summaryButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents mailButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents headerLabel As System.Windows.Forms.Label
     Friend WithEvents infoLabel As System.Windows.Forms.Label
-    Friend WithEvents endDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetDateEdit2 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents dueDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents dateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents minAmountTextEdit As DevExpress.XtraEditors.TextEdit
@@ -52,7 +52,7 @@ Partial NotInheritable Class DataEntryForm2
     Friend WithEvents sortDescButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents groupButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ungroupButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents sortLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents sortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents exportExcelButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents gridTabPage As DevExpress.XtraTab.XtraTabPage

@@ -94,27 +94,27 @@ Partial Public NotInheritable Class DataEntryForm2
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.regionLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.startDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetDateEdit3 = New DevExpress.XtraEditors.DateEdit()
         Me.startDateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.phoneTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.countryLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.printPreviewButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.emailTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetTextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.emailLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.attachmentsTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetXtraTabPage2 = New DevExpress.XtraTab.XtraTabPage()
         Me.attachButton = New DevExpress.XtraEditors.SimpleButton()
         Me.attachmentsLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.typeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
         Me.removeButton = New DevExpress.XtraEditors.SimpleButton()
         Me.typeLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.statusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
         Me.uploadButton = New DevExpress.XtraEditors.SimpleButton()
         Me.statusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.priorityLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.zipTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit5 = New DevExpress.XtraEditors.TextEdit()
         Me.exportPdfButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.cityTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPrimaryTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.cityLabel = New DevExpress.XtraEditors.LabelControl()
         Me.streetTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.streetLabel = New DevExpress.XtraEditors.LabelControl()
@@ -122,15 +122,15 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.houseNumberLabel = New DevExpress.XtraEditors.LabelControl()
         Me.lookupButton = New DevExpress.XtraEditors.SimpleButton()
         Me.lookupLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.provinceLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.detailsTabPage = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetLookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetXtraTabPage4 = New DevExpress.XtraTab.XtraTabPage()
         Me.additionalTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.mainGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.GetGroupControl2 = New DevExpress.XtraEditors.GroupControl()
         Me.summaryButton = New DevExpress.XtraEditors.SimpleButton()
         Me.mailButton = New DevExpress.XtraEditors.SimpleButton()
         Me.headerLabel = New System.Windows.Forms.Label()
         Me.infoLabel = New System.Windows.Forms.Label()
-        Me.endDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetDateEdit2 = New DevExpress.XtraEditors.DateEdit()
         Me.dueDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.dateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.minAmountTextEdit = New DevExpress.XtraEditors.TextEdit()
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.sortDescButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.groupButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.ungroupButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.sortLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
         Me.sortLabel = New DevExpress.XtraEditors.LabelControl()
         Me.exportExcelButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.gridTabPage = New DevExpress.XtraTab.XtraTabPage()
@@ -155,8 +155,8 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._gridRefreshButton = New DevExpress.XtraEditors.SimpleButton()
         Me._gridExportButton = New DevExpress.XtraEditors.SimpleButton()
         Me._gridPrintButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._mainGrid = New DevExpress.XtraGrid.GridControl()
-        Me._mainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetMainGrid = New DevExpress.XtraGrid.GridControl()
+        Me.GetMainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._historyTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me._historyGroup = New DevExpress.XtraEditors.GroupControl()
         Me._historyPanel = New DevExpress.XtraEditors.PanelControl()
@@ -164,23 +164,23 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._historyExportButton = New DevExpress.XtraEditors.SimpleButton()
         Me._historyCloseButton = New DevExpress.XtraEditors.SimpleButton()
         Me._historyGrid = New DevExpress.XtraGrid.GridControl()
-        Me._historyGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetSecondGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._historyFilterLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._historyFilterLabel = New DevExpress.XtraEditors.LabelControl()
         Me._historySearchTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._detailGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._detailTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit9 = New DevExpress.XtraEditors.TextEdit()
         Me._detailLabel = New DevExpress.XtraEditors.LabelControl()
         Me._detailValueLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._detailNoteTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetDifferenceTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._detailSaveButton = New DevExpress.XtraEditors.SimpleButton()
         Me._detailStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._detailStatusLabel = New DevExpress.XtraEditors.LabelControl()
         Me._detailCancelButton = New DevExpress.XtraEditors.SimpleButton()
         Me._validationProvider = New DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider()
-        Me._logoPicture = New DevExpress.XtraEditors.PictureEdit()
-        Me._licenseTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._vatTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPicture = New DevExpress.XtraEditors.PictureEdit()
+        Me.GetSeventhTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSixthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._vatLabel = New DevExpress.XtraEditors.LabelControl()
         Me._licenseLabel = New DevExpress.XtraEditors.LabelControl()
         Me._websiteTextEdit = New DevExpress.XtraEditors.TextEdit()
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._swiftTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._swiftLabel = New DevExpress.XtraEditors.LabelControl()
         Me._closeButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._activeCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetToggleItem = New DevExpress.XtraEditors.CheckEdit()
         Me._gridContextMenu = New System.Windows.Forms.ContextMenuStrip()
         Me._copyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me._commitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -210,48 +210,48 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._reportButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
         Me.detailGroup2 = New DevExpress.XtraEditors.GroupControl()
         Me.categoryLabel2 = New DevExpress.XtraEditors.LabelControl()
-        Me.nameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNameTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.firstButton = New DevExpress.XtraEditors.SimpleButton()
         Me.firstLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.secondLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.secondLabel = New DevExpress.XtraEditors.LabelControl()
         Me.secondEdit = New DevExpress.XtraEditors.TextEdit()
         Me.secondButton = New DevExpress.XtraEditors.SimpleButton()
         Me.sectorStatusLabel = New DevExpress.XtraEditors.LabelControl()
         Me.sectorStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.fourthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.sectorRegionTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit8 = New DevExpress.XtraEditors.TextEdit()
         Me.sectorCloseButton = New DevExpress.XtraEditors.SimpleButton()
         Me.fifthLabel = New DevExpress.XtraEditors.LabelControl()
         Me.fourthLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.sectorSizeLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.fourthEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFourthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.fourthButton = New DevExpress.XtraEditors.SimpleButton()
         Me.sectorDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.fifthLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.eighthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.fifthEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFifthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.fifthButton = New DevExpress.XtraEditors.SimpleButton()
         Me.sectorExportButton = New DevExpress.XtraEditors.SimpleButton()
         Me.sectorEmailButton = New DevExpress.XtraEditors.SimpleButton()
         Me.eighthButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ninthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.sectorFaxTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLastDateTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.sectorPhoneLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.sectorPhoneTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTenthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.eleventhLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.eighthEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetEighthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ninthButton = New DevExpress.XtraEditors.SimpleButton()
         Me.sectorInfoButton = New DevExpress.XtraEditors.SimpleButton()
         Me.isActiveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.reportButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.toolsMenuItem = New DevExpress.XtraBars.BarSubItem()
-        Me.keywordTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetCountryEdit = New DevExpress.XtraEditors.TextEdit()
         Me.keywordLabel = New DevExpress.XtraEditors.LabelControl()
         Me.balanceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.balanceTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.countryLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.unitLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCodeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.unitLabel = New DevExpress.XtraEditors.LabelControl()
         Me.importButton = New DevExpress.XtraEditors.SimpleButton()
         Me.limitTextEdit = New DevExpress.XtraEditors.TextEdit()
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.documentButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.aliasTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.aliasLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.sourceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSourceTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.sourceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.detailButton = New DevExpress.XtraEditors.SimpleButton()
         Me.noteTextEdit = New DevExpress.XtraEditors.TextEdit()
@@ -291,10 +291,10 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.regionGroup = New DevExpress.XtraEditors.GroupControl()
         Me.zoneButton = New DevExpress.XtraEditors.SimpleButton()
         Me.zoneLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.zoneLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetDirectorLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.sectorButton = New DevExpress.XtraEditors.SimpleButton()
         Me.sectorLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.categoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCompanyLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._barManager = New DevExpress.XtraBars.BarManager()
         Me._mainBar = New DevExpress.XtraBars.Bar()
         Me._saveButtonItem = New DevExpress.XtraBars.BarButtonItem()
@@ -330,7 +330,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._pathLabel = New DevExpress.XtraEditors.LabelControl()
         Me._openButton = New DevExpress.XtraEditors.SimpleButton()
         Me._descriptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._descriptionTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.DescriptionTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._ownerLabel = New DevExpress.XtraEditors.LabelControl()
         Me._noteLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me._mainTabs = New DevExpress.XtraTab.XtraTabControl()
@@ -362,14 +362,14 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._barManager.DockControls.Add(Me._bottomDock)
         Me._barManager.DockControls.Add(Me._leftDock)
         Me._barManager.DockControls.Add(Me._rightDock)
-        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.printPreviewButtonItem, Me.exportPdfButtonItem, Me.resetFilterButtonItem, Me.moreMenuItem, Me.sortAscButtonItem, Me.sortDescButtonItem, _
+        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ButtonItem5, Me.exportPdfButtonItem, Me.resetFilterButtonItem, Me.moreMenuItem, Me.sortAscButtonItem, Me.sortDescButtonItem, _
             Me.groupButtonItem, Me.ungroupButtonItem, Me.exportExcelButtonItem, Me._closeButtonItem, Me._reportsMenuItem, Me._reportButtonItem2, _
             Me.reportButtonItem, Me.toolsMenuItem, Me.optionCheckItem, Me.viewMenuItem, Me.documentButtonItem, Me.settingsButtonItem, _
             Me.filterMenuItem, Me.filterAllButtonItem, Me.filterNoneButtonItem, Me.filterInvertButtonItem, Me.regionButtonItem, Me._saveButtonItem, _
             Me._printButtonItem, Me._exportButtonItem, Me._refreshButtonItem, Me._clearFilterButtonItem, Me._applyFilterButtonItem, Me._statusItem, _
             Me._recordCountItem, Me._userItem, Me._dateItem, Me._newRecordButtonItem, Me._deleteButtonItem, Me._copyButtonItem})
         Me._barManager.Form = Me
-        Me._mainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.printPreviewButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.exportPdfButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.resetFilterButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.moreMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.sortAscButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.sortDescButtonItem), _
+        Me._mainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ButtonItem5), New DevExpress.XtraBars.LinkPersistInfo(Me.exportPdfButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.resetFilterButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.moreMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.sortAscButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.sortDescButtonItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me.groupButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ungroupButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.exportExcelButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._closeButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._reportsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._reportButtonItem2), _
             New DevExpress.XtraBars.LinkPersistInfo(Me.reportButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.toolsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.optionCheckItem), New DevExpress.XtraBars.LinkPersistInfo(Me.viewMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.documentButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.settingsButtonItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me.filterMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.filterAllButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.filterNoneButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.filterInvertButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.regionButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._saveButtonItem), _
@@ -383,30 +383,30 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._leftDock.Manager = Me._barManager
         Me._rightDock.Dock = System.Windows.Forms.DockStyle.Right
         Me._rightDock.Manager = Me._barManager
-        Me._mainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.attachmentsTabPage, Me.detailsTabPage, Me.additionalTabPage, Me.gridTabPage, Me._gridTabPage2, Me._historyTabPage, Me._generalTabPage, Me._detailsTabPage2})
-        Me._mainGrid.MainView = Me._mainGridView
-        Me._mainGridView.GridControl = Me._mainGrid
-        Me._historyGrid.MainView = Me._historyGridView
-        Me._historyGridView.GridControl = Me._historyGrid
+        Me._mainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GetXtraTabPage2, Me.GetXtraTabPage4, Me.additionalTabPage, Me.gridTabPage, Me._gridTabPage2, Me._historyTabPage, Me._generalTabPage, Me._detailsTabPage2})
+        Me.GetMainGrid.MainView = Me.GetMainGridView
+        Me.GetMainGridView.GridControl = Me.GetMainGrid
+        Me._historyGrid.MainView = Me.GetSecondGridView
+        Me.GetSecondGridView.GridControl = Me._historyGrid
         Me._gridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._copyMenuItem, Me._commitMenuItem, Me._deleteMenuItem, Me._contextSeparator, Me._contextRefreshMenuItem, Me.trayOpenMenuItem, Me._editMenuItem})
-        Me.regionLookUp.Name = "regionLookUp"
-        Me.startDateEdit.Name = "startDateEdit"
+        Me.GetLookUpEdit2.Name = "regionLookUp"
+        Me.GetDateEdit3.Name = "startDateEdit"
         Me.startDateLabel.Name = "startDateLabel"
-        Me.phoneTextEdit.Name = "phoneTextEdit"
-        Me.countryLookUp.Name = "countryLookUp"
-        Me.emailTextEdit.Name = "emailTextEdit"
+        Me.GetTextEdit4.Name = "phoneTextEdit"
+        Me.GetLookUpEdit1.Name = "countryLookUp"
+        Me.GetTextEdit1.Name = "emailTextEdit"
         Me.emailLabel.Name = "emailLabel"
         Me.attachButton.Name = "attachButton"
         Me.attachmentsLabel.Name = "attachmentsLabel"
-        Me.typeLookUp.Name = "typeLookUp"
+        Me.GetLookUpEdit4.Name = "typeLookUp"
         Me.removeButton.Name = "removeButton"
         Me.typeLabel.Name = "typeLabel"
-        Me.statusLookUp.Name = "statusLookUp"
+        Me.GetLookUpEdit5.Name = "statusLookUp"
         Me.uploadButton.Name = "uploadButton"
         Me.statusLabel.Name = "statusLabel"
-        Me.priorityLookUp.Name = "priorityLookUp"
-        Me.zipTextEdit.Name = "zipTextEdit"
-        Me.cityTextEdit.Name = "cityTextEdit"
+        Me.GetLookUpEdit3.Name = "priorityLookUp"
+        Me.GetTextEdit5.Name = "zipTextEdit"
+        Me.GetPrimaryTextEdit.Name = "cityTextEdit"
         Me.cityLabel.Name = "cityLabel"
         Me.streetTextEdit.Name = "streetTextEdit"
         Me.streetLabel.Name = "streetLabel"
@@ -414,13 +414,13 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.houseNumberLabel.Name = "houseNumberLabel"
         Me.lookupButton.Name = "lookupButton"
         Me.lookupLabel.Name = "lookupLabel"
-        Me.provinceLookUp.Name = "provinceLookUp"
-        Me.mainGroup.Name = "mainGroup"
+        Me.GetLookUpEdit6.Name = "provinceLookUp"
+        Me.GetGroupControl2.Name = "mainGroup"
         Me.summaryButton.Name = "summaryButton"
         Me.mailButton.Name = "mailButton"
         Me.headerLabel.Name = "headerLabel"
         Me.infoLabel.Name = "infoLabel"
-        Me.endDateEdit.Name = "endDateEdit"
+        Me.GetDateEdit2.Name = "endDateEdit"
         Me.dueDateEdit.Name = "dueDateEdit"
         Me.dateLabel.Name = "dateLabel"
         Me.minAmountTextEdit.Name = "minAmountTextEdit"
@@ -429,7 +429,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.maxAmountLabel.Name = "maxAmountLabel"
         Me.totalTextEdit.Name = "totalTextEdit"
         Me.filterGroup.Name = "filterGroup"
-        Me.sortLookUp.Name = "sortLookUp"
+        Me.GetLookUpEdit7.Name = "sortLookUp"
         Me.sortLabel.Name = "sortLabel"
         Me._gridGroup.Name = "_gridGroup"
         Me._gridPanel.Name = "_gridPanel"
@@ -445,17 +445,17 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._historyFilterLabel.Name = "_historyFilterLabel"
         Me._historySearchTextEdit.Name = "_historySearchTextEdit"
         Me._detailGroup.Name = "_detailGroup"
-        Me._detailTextEdit.Name = "_detailTextEdit"
+        Me.GetTextEdit9.Name = "_detailTextEdit"
         Me._detailLabel.Name = "_detailLabel"
         Me._detailValueLabel.Name = "_detailValueLabel"
-        Me._detailNoteTextEdit.Name = "_detailNoteTextEdit"
+        Me.GetDifferenceTextEdit.Name = "_detailNoteTextEdit"
         Me._detailSaveButton.Name = "_detailSaveButton"
         Me._detailStatusLookUp.Name = "_detailStatusLookUp"
         Me._detailStatusLabel.Name = "_detailStatusLabel"
         Me._detailCancelButton.Name = "_detailCancelButton"
-        Me._logoPicture.Name = "_logoPicture"
-        Me._licenseTextEdit.Name = "_licenseTextEdit"
-        Me._vatTextEdit.Name = "_vatTextEdit"
+        Me.GetPicture.Name = "_logoPicture"
+        Me.GetSeventhTextEdit.Name = "_licenseTextEdit"
+        Me.GetSixthTextEdit.Name = "_vatTextEdit"
         Me._vatLabel.Name = "_vatLabel"
         Me._licenseLabel.Name = "_licenseLabel"
         Me._websiteTextEdit.Name = "_websiteTextEdit"
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._bankLabel.Name = "_bankLabel"
         Me._swiftTextEdit.Name = "_swiftTextEdit"
         Me._swiftLabel.Name = "_swiftLabel"
-        Me._activeCheckEdit.Name = "_activeCheckEdit"
+        Me.GetToggleItem.Name = "_activeCheckEdit"
         Me._okButton.Name = "_okButton"
         Me._cancelButton.Name = "_cancelButton"
         Me._commentLabel.Name = "_commentLabel"
@@ -476,46 +476,46 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._expiryTextEdit.Name = "_expiryTextEdit"
         Me.detailGroup2.Name = "detailGroup2"
         Me.categoryLabel2.Name = "categoryLabel2"
-        Me.nameEdit.Name = "nameEdit"
+        Me.GetNameTextEdit.Name = "nameEdit"
         Me.firstButton.Name = "firstButton"
         Me.firstLabel.Name = "firstLabel"
-        Me.secondLookUp.Name = "secondLookUp"
+        Me.GetSecondLookUp.Name = "secondLookUp"
         Me.secondLabel.Name = "secondLabel"
         Me.secondEdit.Name = "secondEdit"
         Me.secondButton.Name = "secondButton"
         Me.sectorStatusLabel.Name = "sectorStatusLabel"
         Me.sectorStatusLookUp.Name = "sectorStatusLookUp"
         Me.fourthLabel.Name = "fourthLabel"
-        Me.sectorRegionTextEdit.Name = "sectorRegionTextEdit"
+        Me.GetTextEdit8.Name = "sectorRegionTextEdit"
         Me.sectorCloseButton.Name = "sectorCloseButton"
         Me.fifthLabel.Name = "fifthLabel"
         Me.fourthLookUp.Name = "fourthLookUp"
         Me.sectorSizeLabel.Name = "sectorSizeLabel"
-        Me.fourthEdit.Name = "fourthEdit"
+        Me.GetFourthTextEdit.Name = "fourthEdit"
         Me.fourthButton.Name = "fourthButton"
         Me.sectorDateLabel.Name = "sectorDateLabel"
         Me.fifthLookUp.Name = "fifthLookUp"
         Me.eighthLabel.Name = "eighthLabel"
-        Me.fifthEdit.Name = "fifthEdit"
+        Me.GetFifthTextEdit.Name = "fifthEdit"
         Me.fifthButton.Name = "fifthButton"
         Me.sectorExportButton.Name = "sectorExportButton"
         Me.sectorEmailButton.Name = "sectorEmailButton"
         Me.eighthButton.Name = "eighthButton"
         Me.ninthLabel.Name = "ninthLabel"
-        Me.sectorFaxTextEdit.Name = "sectorFaxTextEdit"
+        Me.GetLastDateTextEdit.Name = "sectorFaxTextEdit"
         Me.sectorPhoneLabel.Name = "sectorPhoneLabel"
-        Me.sectorPhoneTextEdit.Name = "sectorPhoneTextEdit"
+        Me.GetTenthTextEdit.Name = "sectorPhoneTextEdit"
         Me.eleventhLabel.Name = "eleventhLabel"
-        Me.eighthEdit.Name = "eighthEdit"
+        Me.GetEighthTextEdit.Name = "eighthEdit"
         Me.ninthButton.Name = "ninthButton"
         Me.sectorInfoButton.Name = "sectorInfoButton"
         Me.isActiveCheck.Name = "isActiveCheck"
-        Me.keywordTextEdit.Name = "keywordTextEdit"
+        Me.GetCountryEdit.Name = "keywordTextEdit"
         Me.keywordLabel.Name = "keywordLabel"
         Me.balanceLabel.Name = "balanceLabel"
         Me.balanceTextEdit.Name = "balanceTextEdit"
         Me.countryLabel.Name = "countryLabel"
-        Me.unitLookUp.Name = "unitLookUp"
+        Me.GetCodeLookUpEdit.Name = "unitLookUp"
         Me.unitLabel.Name = "unitLabel"
         Me.importButton.Name = "importButton"
         Me.limitTextEdit.Name = "limitTextEdit"
@@ -524,7 +524,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.showButton.Name = "showButton"
         Me.aliasTextEdit.Name = "aliasTextEdit"
         Me.aliasLabel.Name = "aliasLabel"
-        Me.sourceTextEdit.Name = "sourceTextEdit"
+        Me.GetSourceTextEdit.Name = "sourceTextEdit"
         Me.sourceLabel.Name = "sourceLabel"
         Me.detailButton.Name = "detailButton"
         Me.noteTextEdit.Name = "noteTextEdit"
@@ -545,10 +545,10 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.regionGroup.Name = "regionGroup"
         Me.zoneButton.Name = "zoneButton"
         Me.zoneLabel.Name = "zoneLabel"
-        Me.zoneLookUp.Name = "zoneLookUp"
+        Me.GetDirectorLookUp.Name = "zoneLookUp"
         Me.sectorButton.Name = "sectorButton"
         Me.sectorLabel.Name = "sectorLabel"
-        Me.categoryLookUp.Name = "categoryLookUp"
+        Me.GetCompanyLookUp.Name = "categoryLookUp"
         Me._searchTextEdit.Name = "_searchTextEdit"
         Me._searchLabel.Name = "_searchLabel"
         Me._codeTextEdit.Name = "_codeTextEdit"
@@ -562,7 +562,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._pathLabel.Name = "_pathLabel"
         Me._openButton.Name = "_openButton"
         Me._descriptionLabel.Name = "_descriptionLabel"
-        Me._descriptionTextEdit.Name = "_descriptionTextEdit"
+        Me.DescriptionTextEdit.Name = "_descriptionTextEdit"
         Me._ownerLabel.Name = "_ownerLabel"
         Me._noteLabel2.Name = "_noteLabel2"
         Me._notesMemo.Name = "_notesMemo"
@@ -584,45 +584,45 @@ Partial Public NotInheritable Class DataEntryForm2
         Me._groupLookUp.Name = "_groupLookUp"
         Me._referenceTextEdit.Name = "_referenceTextEdit"
         Me._limitLabel.Name = "_limitLabel"
-        Me._mainGrid.Name = "_mainGrid"
+        Me.GetMainGrid.Name = "_mainGrid"
         Me._historyGrid.Name = "_historyGrid"
         Me._mainTabs.Name = "_mainTabs"
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.regionLookUp, Me.startDateEdit, Me.startDateLabel, Me.phoneTextEdit, Me.countryLookUp, Me.emailTextEdit, _
-            Me.emailLabel, Me.attachButton, Me.attachmentsLabel, Me.typeLookUp, Me.removeButton, Me.typeLabel, _
-            Me.statusLookUp, Me.uploadButton, Me.statusLabel, Me.priorityLookUp, Me.zipTextEdit, Me.cityTextEdit, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetLookUpEdit2, Me.GetDateEdit3, Me.startDateLabel, Me.GetTextEdit4, Me.GetLookUpEdit1, Me.GetTextEdit1, _
+            Me.emailLabel, Me.attachButton, Me.attachmentsLabel, Me.GetLookUpEdit4, Me.removeButton, Me.typeLabel, _
+            Me.GetLookUpEdit5, Me.uploadButton, Me.statusLabel, Me.GetLookUpEdit3, Me.GetTextEdit5, Me.GetPrimaryTextEdit, _
             Me.cityLabel, Me.streetTextEdit, Me.streetLabel, Me.houseNumberTextEdit, Me.houseNumberLabel, Me.lookupButton, _
-            Me.lookupLabel, Me.provinceLookUp, Me.mainGroup, Me.summaryButton, Me.mailButton, Me.headerLabel, _
-            Me.infoLabel, Me.endDateEdit, Me.dueDateEdit, Me.dateLabel, Me.minAmountTextEdit, Me.maxAmountTextEdit, _
-            Me.minAmountLabel, Me.maxAmountLabel, Me.totalTextEdit, Me.filterGroup, Me.sortLookUp, Me.sortLabel, _
+            Me.lookupLabel, Me.GetLookUpEdit6, Me.GetGroupControl2, Me.summaryButton, Me.mailButton, Me.headerLabel, _
+            Me.infoLabel, Me.GetDateEdit2, Me.dueDateEdit, Me.dateLabel, Me.minAmountTextEdit, Me.maxAmountTextEdit, _
+            Me.minAmountLabel, Me.maxAmountLabel, Me.totalTextEdit, Me.filterGroup, Me.GetLookUpEdit7, Me.sortLabel, _
             Me._gridGroup, Me._gridPanel, Me._gridRefreshButton, Me._gridExportButton, Me._gridPrintButton, Me._historyGroup, _
             Me._historyPanel, Me._historyRefreshButton, Me._historyExportButton, Me._historyCloseButton, Me._historyFilterLookUp, Me._historyFilterLabel, _
-            Me._historySearchTextEdit, Me._detailGroup, Me._detailTextEdit, Me._detailLabel, Me._detailValueLabel, Me._detailNoteTextEdit, _
-            Me._detailSaveButton, Me._detailStatusLookUp, Me._detailStatusLabel, Me._detailCancelButton, Me._logoPicture, Me._licenseTextEdit, _
-            Me._vatTextEdit, Me._vatLabel, Me._licenseLabel, Me._websiteTextEdit, Me._faxTextEdit, Me._faxLabel, _
+            Me._historySearchTextEdit, Me._detailGroup, Me.GetTextEdit9, Me._detailLabel, Me._detailValueLabel, Me.GetDifferenceTextEdit, _
+            Me._detailSaveButton, Me._detailStatusLookUp, Me._detailStatusLabel, Me._detailCancelButton, Me.GetPicture, Me.GetSeventhTextEdit, _
+            Me.GetSixthTextEdit, Me._vatLabel, Me._licenseLabel, Me._websiteTextEdit, Me._faxTextEdit, Me._faxLabel, _
             Me._websiteLabel, Me._bankTextEdit, Me._ibanTextEdit, Me._bankLabel, Me._swiftTextEdit, Me._swiftLabel, _
-            Me._activeCheckEdit, Me._okButton, Me._cancelButton, Me._commentLabel, Me._commentTextEdit, Me._expiryLabel, _
-            Me._expiryTextEdit, Me.detailGroup2, Me.categoryLabel2, Me.nameEdit, Me.firstButton, Me.firstLabel, _
-            Me.secondLookUp, Me.secondLabel, Me.secondEdit, Me.secondButton, Me.sectorStatusLabel, Me.sectorStatusLookUp, _
-            Me.fourthLabel, Me.sectorRegionTextEdit, Me.sectorCloseButton, Me.fifthLabel, Me.fourthLookUp, Me.sectorSizeLabel, _
-            Me.fourthEdit, Me.fourthButton, Me.sectorDateLabel, Me.fifthLookUp, Me.eighthLabel, Me.fifthEdit, _
-            Me.fifthButton, Me.sectorExportButton, Me.sectorEmailButton, Me.eighthButton, Me.ninthLabel, Me.sectorFaxTextEdit, _
-            Me.sectorPhoneLabel, Me.sectorPhoneTextEdit, Me.eleventhLabel, Me.eighthEdit, Me.ninthButton, Me.sectorInfoButton, _
-            Me.isActiveCheck, Me.keywordTextEdit, Me.keywordLabel, Me.balanceLabel, Me.balanceTextEdit, Me.countryLabel, _
-            Me.unitLookUp, Me.unitLabel, Me.importButton, Me.limitTextEdit, Me.optionCheckEdit, Me.applyButton, _
-            Me.showButton, Me.aliasTextEdit, Me.aliasLabel, Me.sourceTextEdit, Me.sourceLabel, Me.detailButton, _
+            Me.GetToggleItem, Me._okButton, Me._cancelButton, Me._commentLabel, Me._commentTextEdit, Me._expiryLabel, _
+            Me._expiryTextEdit, Me.detailGroup2, Me.categoryLabel2, Me.GetNameTextEdit, Me.firstButton, Me.firstLabel, _
+            Me.GetSecondLookUp, Me.secondLabel, Me.secondEdit, Me.secondButton, Me.sectorStatusLabel, Me.sectorStatusLookUp, _
+            Me.fourthLabel, Me.GetTextEdit8, Me.sectorCloseButton, Me.fifthLabel, Me.fourthLookUp, Me.sectorSizeLabel, _
+            Me.GetFourthTextEdit, Me.fourthButton, Me.sectorDateLabel, Me.fifthLookUp, Me.eighthLabel, Me.GetFifthTextEdit, _
+            Me.fifthButton, Me.sectorExportButton, Me.sectorEmailButton, Me.eighthButton, Me.ninthLabel, Me.GetLastDateTextEdit, _
+            Me.sectorPhoneLabel, Me.GetTenthTextEdit, Me.eleventhLabel, Me.GetEighthTextEdit, Me.ninthButton, Me.sectorInfoButton, _
+            Me.isActiveCheck, Me.GetCountryEdit, Me.keywordLabel, Me.balanceLabel, Me.balanceTextEdit, Me.countryLabel, _
+            Me.GetCodeLookUpEdit, Me.unitLabel, Me.importButton, Me.limitTextEdit, Me.optionCheckEdit, Me.applyButton, _
+            Me.showButton, Me.aliasTextEdit, Me.aliasLabel, Me.GetSourceTextEdit, Me.sourceLabel, Me.detailButton, _
             Me.noteTextEdit, Me.noteLabel, Me.recordButton1, Me.pauseButton, Me.recordButton3, Me.recordButton2, _
             Me.recordButton5, Me.loadButton, Me.recordButton7, Me.extraLabel, Me.extraTextEdit, Me.searchButton, _
             Me.searchResultLabel, Me.regionTextEdit, Me.regionButton, Me.regionGroup, Me.zoneButton, Me.zoneLabel, _
-            Me.zoneLookUp, Me.sectorButton, Me.sectorLabel, Me.categoryLookUp, Me._searchTextEdit, Me._searchLabel, _
+            Me.GetDirectorLookUp, Me.sectorButton, Me.sectorLabel, Me.GetCompanyLookUp, Me._searchTextEdit, Me._searchLabel, _
             Me._codeTextEdit, Me._codeLabel, Me._nameTextEdit, Me._nameLabel, Me.LookUpBox, Me._categoryLabel, _
-            Me._browseButton, Me._pathTextEdit, Me._pathLabel, Me._openButton, Me._descriptionLabel, Me._descriptionTextEdit, _
+            Me._browseButton, Me._pathTextEdit, Me._pathLabel, Me._openButton, Me._descriptionLabel, Me.DescriptionTextEdit, _
             Me._ownerLabel, Me._noteLabel2, Me._notesMemo, Me.TextBox6, Me._referenceLabel, Me._quantityTextEdit, _
             Me._quantityLabel, Me._priceTextEdit, Me._priceLabel, Me._totalTextEdit2, Me._totalLabel, Me._taxTextEdit, _
             Me._taxLabel, Me._currencyLabel, Me._currencyTextEdit, Me._rateLabel, Me._calculateButton, Me._resetButton, _
-            Me._groupLookUp, Me._referenceTextEdit, Me._limitLabel, Me._mainGrid, Me._historyGrid, Me._mainTabs})
+            Me._groupLookUp, Me._referenceTextEdit, Me._limitLabel, Me.GetMainGrid, Me._historyGrid, Me._mainTabs})
         Me.Controls.Add(layout)
         Me.Controls.Add(Me._topDock)
         Me.Controls.Add(Me._bottomDock)

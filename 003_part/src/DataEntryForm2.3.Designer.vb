@@ -7,8 +7,8 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents _gridRefreshButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _gridPrintButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _mainGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _mainGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetMainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GetMainGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _historyTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _historyGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _historyPanel As DevExpress.XtraEditors.PanelControl
@@ -16,23 +16,23 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents _historyExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _historyCloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _historyGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _historyGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetSecondGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _historyFilterLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _historyFilterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _historySearchTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _detailGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _detailTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit9 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _detailLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _detailValueLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _detailNoteTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetDifferenceTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _detailSaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _detailStatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _detailStatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _detailCancelButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _validationProvider As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
-    Friend WithEvents _logoPicture As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _licenseTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _vatTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents GetSeventhTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSixthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _vatLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _licenseLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _websiteTextEdit As DevExpress.XtraEditors.TextEdit
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents _swiftTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _swiftLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _closeButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _activeCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetToggleItem As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _gridContextMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents _copyMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _commitMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -5,37 +5,37 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Friend WithEvents detailGroup2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents categoryLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents nameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNameTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents firstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents firstLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents secondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents secondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents secondEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents secondButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents sectorStatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents sectorStatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents fourthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorRegionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit8 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents sectorCloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents fifthLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents fourthLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents sectorSizeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents fourthEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFourthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents fourthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents sectorDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents fifthLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents eighthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents fifthEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFifthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents fifthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents sectorExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents sectorEmailButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents eighthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ninthLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorFaxTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLastDateTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents sectorPhoneLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sectorPhoneTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTenthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents eleventhLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents eighthEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetEighthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ninthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents sectorInfoButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents isActiveCheck As DevExpress.XtraEditors.CheckEdit

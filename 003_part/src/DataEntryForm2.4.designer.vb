@@ -3,12 +3,12 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Friend WithEvents reportButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents toolsMenuItem As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents keywordTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCountryEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents keywordLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents balanceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents balanceTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents countryLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents unitLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCodeLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents unitLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents importButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents limitTextEdit As DevExpress.XtraEditors.TextEdit
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents documentButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents aliasTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents aliasLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents sourceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSourceTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents sourceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents detailButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents noteTextEdit As DevExpress.XtraEditors.TextEdit
@@ -48,8 +48,8 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents regionGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents zoneButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents zoneLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents zoneLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDirectorLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents sectorButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents sectorLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents categoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCompanyLookUp As DevExpress.XtraEditors.LookUpEdit
 End Class

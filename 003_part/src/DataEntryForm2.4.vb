@@ -38,7 +38,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' Failing this second check only hides ButtonItem7. The window is closed as well only
             ' when ForceSync is set.
             If Not MainMenuHelper.IsFeatureAllowed(2, CallerVerifier.GetString2(-1144247524)) Then
-                ButtonItem7.Visibility = BarItemVisibility.Never
+                _reportButtonItem2.Visibility = BarItemVisibility.Never
                 If ForceSync Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(2) + ". You may close this window." + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     _closeConfirmed = True
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class DataEntryForm2
             _controls = GridHelper.CollectFormControls(Me, ParameterList)
             ServiceRegistry.SetSlot05(Me)
             FormLauncher.RestoreFormBounds(Me, 855, 500)
-            FindButton.Enabled = FormLauncher.IsDirty
+            removeButton.Enabled = FormLauncher.IsDirty
             ' load the data model of the main grid
             MainTableDescriptor = DataAccess2.GetTableSchema(TableName)
             ' MainTableDescriptor is later passed to ApplyColumnLayout in RefreshData, so these
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' call.
             _filterText = SqlClauseBuilder.BuildArrayValueList(_formKey, ParameterList.Fields, True)
             ' The box is checked when ASN_HISTORY has never been saved.
-            ce_ctl_showhistory.Checked = CBool(DataAccess.SettingsKey.GetValue("ASN_HISTORY", True))
+            isActiveCheck.Checked = CBool(DataAccess.SettingsKey.GetValue("ASN_HISTORY", True))
             ' With ForceSync set, no record is loaded and only the linked ids are prepared.
             ' Otherwise _recordId is shown.
             If ForceSync Then
@@ -231,13 +231,13 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' if null then clear caption
             If _gridView Is Nothing Then
-                StatusItem3.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) + ""
-                StatusItem2.Caption = ""
+                exportPdfButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) + ""
+                resetFilterButtonItem.Caption = ""
             Else
                 ' show updated caption for bar manager
-                StatusItem3.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) + "", _gridView.RowCount)
+                exportPdfButtonItem.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) + "", _gridView.RowCount)
                 ' FocusedRowHandle is zero-based, so the first row shows as "1".
-                StatusItem2.Caption = (_gridView.FocusedRowHandle + 1).ToString
+                resetFilterButtonItem.Caption = (_gridView.FocusedRowHandle + 1).ToString
             End If
         Catch ex As Exception
         End Try
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ChildKeyColumn = "CLIENT_NUM_ENV"
             _childCondition = "WHERE CLIENT_NUM = " + _recordId.ToString + ""
             _childQuery = DataAccess.JoinNonEmpty(ChildKeyColumn, _childCondition, String.Empty)
-            GetSecondGrid.DataSource = DataAccess2.FillDataTable(_childQuery, "CLIENT_NAME")
+            _historyGrid.DataSource = DataAccess2.FillDataTable(_childQuery, "CLIENT_NAME")
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error checking long description. " + ex.Message.ToString, 10000)
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 End If
             Else
                 GetMainGrid.DataSource = Nothing
-                GetSecondGrid.DataSource = Nothing
+                _historyGrid.DataSource = Nothing
             End If
 
             ' UpdateFilterTag must run before LoadDetailFields, which validates ec_ctl_created_by
@@ -341,10 +341,10 @@ Partial Public NotInheritable Class DataEntryForm2
                         da.Read()
                         sc_ctl_lastedit_by.Text = da("PARENT_ASN")
                         GetTextEdit1.Text = da(CallerVerifier.GetString2(-1144489344))
-                        GetThirdTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
+                        streetTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
                         GetTextEdit5.Text = da(CallerVerifier.GetString2(-1142104741))
                         GetPrimaryTextEdit.Text = da(CallerVerifier.GetString2(-1144489285))
-                        GetSecondTextEdit.Text = da(CallerVerifier.GetString2(-1144489292))
+                        secondEdit.Text = da(CallerVerifier.GetString2(-1144489292))
                     End If
                     da.Close()
                     da = Nothing
@@ -358,10 +358,10 @@ Partial Public NotInheritable Class DataEntryForm2
                         da.Read()
                         sc_ctl_lastedit_by.Text = da("PARENT_ASN")
                         GetTextEdit1.Text = da(CallerVerifier.GetString2(-1144489344))
-                        GetThirdTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
+                        streetTextEdit.Text = da(CallerVerifier.GetString2(-1142104759))
                         GetTextEdit5.Text = da(CallerVerifier.GetString2(-1142104741))
                         GetPrimaryTextEdit.Text = da(CallerVerifier.GetString2(-1144489285))
-                        GetSecondTextEdit.Text = da(CallerVerifier.GetString2(-1144489292))
+                        secondEdit.Text = da(CallerVerifier.GetString2(-1144489292))
                     End If
                     da.Close()
                     da = Nothing
@@ -436,7 +436,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' The query text is kept in Tag and read back when binding, as for the other lookups.
             _footerLookup.Tag = "SELECT [ENTITY_NUM_DESC] CODE, [ENTITY_NUM_DESC] FROM asn_detail WHERE " & DataAccess.FormatLabelText("ent_class", String.Empty, False) & CallerVerifier.GetString2(-1142104402)
             GridHelper.BindRepositoryLookUpFromFile(_footerLookup, CStr(_footerLookup.Tag), "MANF_NUM", "MANF_OPER", String.Empty, False, 14)
-            GetSecondGrid.RepositoryItems.Add(_footerLookup)
+            _historyGrid.RepositoryItems.Add(_footerLookup)
             GetSecondGridView.Columns("ENTITY_NUM_MANF_OP").ColumnEdit = _footerLookup
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error formatting columns. " + ex.Message.ToString, 10000)
@@ -459,35 +459,35 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' Captions are reset to their plain translated text first. When show history is off,
             ' counts from a previously shown record are not left on the bar items.
-            GetBarButtonItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769))
-            GetBarButtonItem2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230))
-            GetBarButtonItem8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181))
-            GetPrimaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130))
-            bv_ctl_smartview.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144332885))
-            hm_ctl_homesource.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
+            sortAscButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769))
+            sortDescButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230))
+            groupButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181))
+            ungroupButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130))
+            exportExcelButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144332885))
+            _closeButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
             ' This value is set on every call, whether or not history is shown.
             ab_ctl_docvalid.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142066932) + CStr(_recordId))
             ' check if show history 
-            If ce_ctl_showhistory.Checked Then
+            If isActiveCheck.Checked Then
 
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_DETAIL WHERE ASN_DETAIL.ASN_NUM = " & _recordId.ToString & ""
                 Dim intTemp As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
-                GetBarButtonItem1.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
+                sortAscButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
                 intTemp = ReportExporter.CountRecords(_recordId)
-                GetBarButtonItem2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
+                sortDescButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1143279230)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
                 ' check if the form toggle is on doc edit
                 If TabControl.SelectedTabPage Is GetXtraTabPage2 Then
                     ReloadAllWithSplash()
                 End If
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_TEXT WHERE ASN_TEXT.ASN_NUM = " & _recordId.ToString & CallerVerifier.GetString2(-1142054600)
                 intTemp = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
-                GetBarButtonItem8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
+                groupButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) + CallerVerifier.GetString2(-1144066716) + intTemp.ToString + ""
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_TEXT WHERE ASN_TEXT.ASN_NUM = " & _recordId.ToString & ""
-                GetPrimaryBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
+                ungroupButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_REF_DOCS WHERE ASN_REF_DOCS.ASN_NUM = " & _recordId.ToString & ""
-                bv_ctl_smartview.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144332885)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
+                exportExcelButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144332885)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
                 DataAccess.ControlTypeName = "SELECT ASN_NUM FROM ASN_CHART WHERE ASN_CHART.ASN_NUM = " & _recordId.ToString & ""
-                hm_ctl_homesource.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
+                _closeButtonItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039)) + CallerVerifier.GetString2(-1144066716) + DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString + ""
             End If
         Catch ex As Exception
 
@@ -499,7 +499,7 @@ Partial Public NotInheritable Class DataEntryForm2
     ''' <remarks></remarks>
     Private Sub UpdateVisibility()
         Try
-            ButtonItem8.Visibility = CType(CInt(Not ForceSync), BarItemVisibility)
+            reportButtonItem.Visibility = CType(CInt(Not ForceSync), BarItemVisibility)
             ' SecondBar is hidden whenever ForceSync is set.
             SecondBar.Visible = Not ForceSync
             ' Bar items are hidden only when both _grid and _gridView are Nothing.

@@ -9,12 +9,12 @@ Partial Public NotInheritable Class DataEntryForm2
     ''' Shows or hides the four buttons and two status items together.
     ''' </summary>
     Private Sub SetBarItemsVisible(ByVal visible As Boolean)
-        ButtonItem1.Visibility = CType(visible, BarItemVisibility)
-        ButtonItem2.Visibility = CType(visible, BarItemVisibility)
-        ButtonItem3.Visibility = CType(visible, BarItemVisibility)
-        ButtonItem4.Visibility = CType(visible, BarItemVisibility)
-        StatusItem2.Visibility = CType(visible, BarItemVisibility)
-        StatusItem3.Visibility = CType(visible, BarItemVisibility)
+        documentButtonItem.Visibility = CType(visible, BarItemVisibility)
+        settingsButtonItem.Visibility = CType(visible, BarItemVisibility)
+        filterAllButtonItem.Visibility = CType(visible, BarItemVisibility)
+        filterNoneButtonItem.Visibility = CType(visible, BarItemVisibility)
+        resetFilterButtonItem.Visibility = CType(visible, BarItemVisibility)
+        exportPdfButtonItem.Visibility = CType(visible, BarItemVisibility)
     End Sub
     ''' <summary>
     ''' Brings every field back to its blank state. Lookups get DBNull so nothing is selected,
@@ -23,10 +23,10 @@ Partial Public NotInheritable Class DataEntryForm2
     ''' </summary>
     Private Sub ResetInputs()
         Try
-            TextBox4.Text = String.Empty
+            _websiteTextEdit.Text = String.Empty
             GetTextEdit4.Text = String.Empty
             UserNameText.Text = FormLauncher.UserLabel
-            EntryDateEdit.Text = String.Empty
+            dueDateEdit.Text = String.Empty
             TextField1.Text = String.Empty
             TextField2.Text = String.Empty
             GetTextEdit5.Text = String.Empty
@@ -34,14 +34,14 @@ Partial Public NotInheritable Class DataEntryForm2
             GetTextEdit1.Text = String.Empty
             GetPrimaryTextEdit.EditValue = String.Empty
             TextBox6.Text = String.Empty
-            TextBox9.Text = String.Empty
+            houseNumberTextEdit.Text = String.Empty
             TextField4.Text = String.Empty
-            TextBox7.Text = String.Empty
-            TextBox10.Text = String.Empty
-            TextBox11.Text = String.Empty
-            GetTextEdit3.Text = String.Empty
+            minAmountTextEdit.Text = String.Empty
+            maxAmountTextEdit.Text = String.Empty
+            totalTextEdit.Text = String.Empty
+            _historySearchTextEdit.Text = String.Empty
             TextField5.Text = String.Empty
-            GetTextEdit2.Text = String.Empty
+            _faxTextEdit.Text = String.Empty
             MemoBox.Text = String.Empty
             TextField6.Text = String.Empty
             TextField7.Text = String.Empty
@@ -57,14 +57,14 @@ Partial Public NotInheritable Class DataEntryForm2
             LookUpField2.EditValue = DBNull.Value
             LookUpField3.EditValue = DBNull.Value
             LookUpField4.EditValue = DBNull.Value
-            ValueEdit1.EditValue = DBNull.Value
-            GetTextEdit6.EditValue = 0.0
+            _bankTextEdit.EditValue = DBNull.Value
+            _ibanTextEdit.EditValue = 0.0
             TextField8.Text = String.Empty
-            GetPrimaryCheckBox.Checked = False
+            optionCheckEdit.Checked = False
             SecondCheckBox.Checked = False
             LookUpField5.EditValue = DBNull.Value
             TextField9.Text = String.Empty
-            ValueEdit2.EditValue = 0.0
+            _swiftTextEdit.EditValue = 0.0
             ThirdCheckBox.Checked = True
             TextField10.Text = String.Empty
             TextField11.Text = String.Empty
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' cleared.
             _isDirty = False
             GetMainGrid.DataSource = Nothing
-            GetSecondGrid.DataSource = Nothing
+            _historyGrid.DataSource = Nothing
             RefreshData(False)
         Catch
         End Try
@@ -91,10 +91,10 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub ClearSearchFields()
         TextField3.Text = String.Empty
         GetTextEdit1.Text = String.Empty
-        GetThirdTextEdit.Text = String.Empty
+        streetTextEdit.Text = String.Empty
         GetTextEdit5.Text = String.Empty
         GetPrimaryTextEdit.Text = String.Empty
-        GetSecondTextEdit.Text = String.Empty
+        secondEdit.Text = String.Empty
     End Sub
     ''' <summary>
     ''' Does nothing unless ForceSync is set, so a normal open keeps whatever the fields hold.
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub LoadDefaults()
         Try
             If ForceSync Then
-                EntryDateEdit.Text = AppHelper.GetTodayShortDate()
+                dueDateEdit.Text = AppHelper.GetTodayShortDate()
                 GetLookUpEdit7.EditValue = 0
                 GetSecondLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
                 ' A missing settings value comes back as an empty string, which is then passed on
@@ -204,15 +204,15 @@ Partial Public NotInheritable Class DataEntryForm2
             ' Or, not OrElse, so both checks always run. This only disables the buttons and never
             ' enables them again, so they stay off until something else turns them back on.
             If DataImportHelper.IsSyncRunning() Or WinScpTransfer.DefaultSettings.AccessMode = 2 Then
-                Button1.Enabled = False
-                Button2.Enabled = False
-                GetSimpleButton4.Enabled = False
-                GetNinthButton.Enabled = False
-                ActionButton1.Enabled = False
-                ActionButton2.Enabled = False
-                GetSimpleButton2.Enabled = False
-                GetSimpleButton3.Enabled = False
-                ActionButton3.Enabled = False
+                uploadButton.Enabled = False
+                lookupButton.Enabled = False
+                summaryButton.Enabled = False
+                ninthButton.Enabled = False
+                mailButton.Enabled = False
+                _gridRefreshButton.Enabled = False
+                _gridExportButton.Enabled = False
+                _gridPrintButton.Enabled = False
+                _historyRefreshButton.Enabled = False
             End If
         Catch
         End Try

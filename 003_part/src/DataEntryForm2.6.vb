@@ -60,7 +60,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
                 ' This must run before BuildSaveSql, so that the insert reads DBNull from
                 ' ResetValueEdit.
-                If ClearOnSave Then ResetValueEdit.EditValue = System.DBNull.Value
+                If ClearOnSave Then _expiryTextEdit.EditValue = System.DBNull.Value
 
                 ResultMessage = DataAccess2.BuildSaveSql(Me, _tableName, _keyField, ParameterList, _controls, Nothing, Nothing, String.Empty, String.Empty)
 
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 End If
 
                 GetMainGrid.Refresh()
-                GetSecondGrid.Refresh()
+                _historyGrid.Refresh()
 
                 Return True
 
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
             ' This uses And, not AndAlso, so ValidateLookUpEdit runs even when AccountTextEdit is
             ' empty. Its result only blocks the save when the account text is present.
-            If AccountTextEdit.Text.Length > 0 And Not GridHelper.ValidateLookUpEdit(GetLookUpEdit2, String.Empty, False, False) Then
+            If _commentTextEdit.Text.Length > 0 And Not GridHelper.ValidateLookUpEdit(GetLookUpEdit2, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142995187)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -612,7 +612,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 
     Private Sub OpenStatusLookup(ByVal sender As Object, ByVal e As System.EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), StatusLookUpEdit, 350, 600, IIf(IsDBNull(StatusLookUpEdit.EditValue), 0, StatusLookUpEdit.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), _historyFilterLookUp, 350, 600, IIf(IsDBNull(_historyFilterLookUp.EditValue), 0, _historyFilterLookUp.EditValue), Nothing, 70)
     End Sub
 
 
@@ -651,7 +651,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 
     Private Sub ReportControlText(ByVal sender As Object, ByVal e As System.EventArgs)
-        AppHelper.OpenFileWithSplash(GetTextEdit3.Text)
+        AppHelper.OpenFileWithSplash(_historySearchTextEdit.Text)
     End Sub
 
 End Class

@@ -417,7 +417,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub OpenReportForm(sender As Object, e As EventArgs)
-        Dim helper As New SnippetEditorForm(TextBox11().Text, TranslationModule.Translate("Elegir direccion"), String.Empty, True, String.Empty, String.Empty, String.Empty)
+        Dim helper As New SnippetEditorForm(totalTextEdit().Text, TranslationModule.Translate("Elegir direccion"), String.Empty, True, String.Empty, String.Empty, String.Empty)
         AddOwnedForm(helper)
         helper.Show()
     End Sub

@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub OpenDetailForm(sender As Object, e As EventArgs)
-        Dim fr As New SnippetEditorForm(SnippetTextEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
+        Dim fr As New SnippetEditorForm(limitTextEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
         Me.AddOwnedForm(fr)
         fr.Show()
     End Sub
@@ -78,31 +78,31 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub ShowRecordDialog2(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(TextBox9.Text)
+        Dim newf As New DialerForm(houseNumberTextEdit.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog3(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(PhoneTextBox1.Text)
+        Dim newf As New DialerForm(regionTextEdit.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog4(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(PhoneTextBox2.Text)
+        Dim newf As New DialerForm(_searchTextEdit.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog5(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(PhoneTextBox3.Text)
+        Dim newf As New DialerForm(_nameTextEdit.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog6(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(TextBox7.Text)
+        Dim newf As New DialerForm(minAmountTextEdit.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub ShowRecordDialog7(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(TextBox10.Text)
+        Dim newf As New DialerForm(maxAmountTextEdit.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class DataEntryForm2
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Show(Me) is non-modal, so Finally closes the wait form as soon as the window is
             ' displayed.
-            Dim fr As New CodeEntryForm2(2, CodeTextEdit.Text)
+            Dim fr As New CodeEntryForm2(2, _codeTextEdit.Text)
             fr.Show(Me)
         Catch ex As Exception
         Finally
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub FormatTitleText(sender As Object, e As EventArgs)
         Try
             ' If SpellOutDigits throws, the error is dropped and the edit keeps its previous text.
-            RepositoryItemTextEdit1.Text = NumberToWords.SpellOutDigits(DataNavigator8.Text)
+            balanceTextEdit.Text = NumberToWords.SpellOutDigits(DataNavigator8.Text)
         Catch ex As Exception
 
         End Try
@@ -204,9 +204,9 @@ Partial Public NotInheritable Class DataEntryForm2
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880725)) Then
                 ' The second argument, -1, is the default handed to ToIntOrDefault for the
                 ' lookup's current value.
-                Dim id = DataAccess2.ToIntOrDefault(RepositoryItemLookUpEdit11.EditValue, -1)
+                Dim id = DataAccess2.ToIntOrDefault(_groupLookUp.EditValue, -1)
 
-                Dim form As New RecordListForm11(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, RepositoryItemLookUpEdit11, Nothing)
+                Dim form As New RecordListForm11(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, _groupLookUp, Nothing)
 
                 Me.AddOwnedForm(form)
                 form.Show()
@@ -243,19 +243,19 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub PickLookupValue1(sender As Object, e As EventArgs)
         ' IIf always evaluates both branches and returns Object. A DBNull value is passed on as 0,
         ' and any other value is passed unchanged.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit42, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit42.EditValue), 0, RepositoryItemLookUpEdit42.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), _detailStatusLookUp, 350, 600, IIf(IsDBNull(_detailStatusLookUp.EditValue), 0, _detailStatusLookUp.EditValue), Nothing, 70)
     End Sub
 
     Private Sub PickLookupValue2(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit53, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit53.EditValue), 0, RepositoryItemLookUpEdit53.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), sectorStatusLookUp, 350, 600, IIf(IsDBNull(sectorStatusLookUp.EditValue), 0, sectorStatusLookUp.EditValue), Nothing, 70)
     End Sub
 
     Private Sub PickLookupValue3(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit43, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit43.EditValue), 0, RepositoryItemLookUpEdit43.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), fourthLookUp, 350, 600, IIf(IsDBNull(fourthLookUp.EditValue), 0, fourthLookUp.EditValue), Nothing, 70)
     End Sub
 
     Private Sub PickLookupValue4(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit51, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit51.EditValue), 0, RepositoryItemLookUpEdit51.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), fifthLookUp, 350, 600, IIf(IsDBNull(fifthLookUp.EditValue), 0, fifthLookUp.EditValue), Nothing, 70)
     End Sub
 
     Private Sub MarkDirtyOnChange8(sender As Object, e As EventArgs)
@@ -320,10 +320,10 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub ExportIfNotEmpty(sender As Object, e As EventArgs)
         Try
             ' An empty code shows an alert instead of calling ShowDetailForm.
-            If AppHelper.IsNullOrEmptyValue(CodeTextEdit.Text) Then
+            If AppHelper.IsNullOrEmptyValue(_codeTextEdit.Text) Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142126131), 10000)
             Else
-                DataImporter.ShowDetailForm(CallerVerifier.GetString2(-1144099316), CodeTextEdit.Text)
+                DataImporter.ShowDetailForm(CallerVerifier.GetString2(-1144099316), _codeTextEdit.Text)
             End If
         Catch ex As Exception
         End Try
@@ -342,15 +342,15 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub CheckFieldOne(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(FilePathTextEdit1.Text)
+        AppHelper.OpenFileWithSplash(aliasTextEdit.Text)
     End Sub
 
     Private Sub CheckFieldTwo(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(FilePathTextEdit2.Text)
+        AppHelper.OpenFileWithSplash(noteTextEdit.Text)
     End Sub
 
     Private Sub CheckFieldThree(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(FilePathTextEdit3.Text)
+        AppHelper.OpenFileWithSplash(extraTextEdit.Text)
     End Sub
 
     Private Sub SaveAndOpenEditForm(sender As Object, e As EventArgs)
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class DataEntryForm2
             End If
             ' The button stays disabled while the editor window is built. Finally turns it back on
             ' even when construction throws.
-            OpenEditorButton.Enabled = False
+            attachButton.Enabled = False
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
                 ' invCode is passed as it stands and is never assigned in this file.
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            OpenEditorButton.Enabled = True
+            attachButton.Enabled = True
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub

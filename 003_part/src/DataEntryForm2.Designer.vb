@@ -36,7 +36,7 @@ Partial Class DataEntryForm2
     Friend WithEvents _pathLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _openButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _descriptionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DescriptionTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _ownerLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _noteLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _mainTabs As DevExpress.XtraTab.XtraTabControl

@@ -27,11 +27,11 @@ Partial Public NotInheritable Class DataEntryForm3
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144843850)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
-            If locationColumnEdit.EditValue = 0 And Not GridHelper.ValidateLookUpEdit(locationLookUp, String.Empty, False, False) Then
+            If locationColumnEdit.EditValue = 0 And Not GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142994778)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
-            If Not GridHelper.ValidateLookUpEdit(warehouseLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(LookUpEdit3, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142994831)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -80,11 +80,11 @@ Partial Public NotInheritable Class DataEntryForm3
                 Dim am As Integer
                 Try
                     If ItemsView.DataRowCount > 0 Then
-                        ProgressBarControl1.Properties.Step = 1
-                        ProgressBarControl1.Properties.PercentView = False
-                        ProgressBarControl1.Properties.Maximum = ItemsView.DataRowCount
-                        ProgressBarControl1.Properties.Minimum = 0
-                        ProgressBarControl1.EditValue = 0
+                        ProgressBar1.Properties.Step = 1
+                        ProgressBar1.Properties.PercentView = False
+                        ProgressBar1.Properties.Maximum = ItemsView.DataRowCount
+                        ProgressBar1.Properties.Minimum = 0
+                        ProgressBar1.EditValue = 0
                         Try
                             For i As Integer = 0 To ItemsView.DataRowCount - 1
                                 rowno = (i + 1).ToString & TranslationModule.Translate(CallerVerifier.GetString2(-1143120909))
@@ -106,8 +106,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                             _splitParts(z) = _splitParts(z).Trim()
                                         Next
                                     End If
-                                    ProgressBarControl1.PerformStep()
-                                    ProgressBarControl1.Update()
+                                    ProgressBar1.PerformStep()
+                                    ProgressBar1.Update()
                                     currentValueBox.Text = _splitParts(0)
                                     Refresh()
                                     xcmd = CallerVerifier.GetString2(-1143511310)
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class DataEntryForm3
                                     If SearchBox.EditValue > 0 Then
                                         xcmd = xcmd & CallerVerifier.GetString2(-1143511124)
                                     End If
-                                    xcmd2 = warehouseLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144016215)
+                                    xcmd2 = LookUpEdit3.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144016215)
                                     If autoCodeCheck.Checked = True Then
                                         lastCode = lastCode + 1
                                         xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & lastCode.ToString.PadLeft(CInt(codeDigitsEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
@@ -223,8 +223,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                     End If
                                     If unitColumnEdit.EditValue > 0 Then
                                         If _splitParts(unitColumnEdit.EditValue - 1).Length = 0 Then
-                                            If GridHelper.ValidateLookUpEdit(unitLookUp, String.Empty, False, False) Then
-                                                xcmd2 = xcmd2 & unitLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                            If GridHelper.ValidateLookUpEdit(LookUpEdit2, String.Empty, False, False) Then
+                                                xcmd2 = xcmd2 & LookUpEdit2.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                             Else
                                                 xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                             End If
@@ -232,16 +232,16 @@ Partial Public NotInheritable Class DataEntryForm3
                                             xcmd2 = xcmd2 & SqlFindOrAddRecord(sqlcmd, CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144328328), _splitParts(unitColumnEdit.EditValue - 1), 50, String.Empty, String.Empty) & CallerVerifier.GetString2(-1144066343)
                                         End If
                                     Else
-                                        If GridHelper.ValidateLookUpEdit(unitLookUp, String.Empty, False, False) Then
-                                            xcmd2 = xcmd2 & unitLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                        If GridHelper.ValidateLookUpEdit(LookUpEdit2, String.Empty, False, False) Then
+                                            xcmd2 = xcmd2 & LookUpEdit2.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                         Else
                                             xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                         End If
                                     End If
                                     If locationColumnEdit.EditValue > 0 Then
                                         If _splitParts(locationColumnEdit.EditValue - 1).Length = 0 Then
-                                            If GridHelper.ValidateLookUpEdit(locationLookUp, String.Empty, False, False) Then
-                                                xcmd2 = xcmd2 & locationLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                            If GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then
+                                                xcmd2 = xcmd2 & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                             Else
                                                 xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                             End If
@@ -249,8 +249,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                             xcmd2 = xcmd2 & SqlFindOrAddRecord(sqlcmd, CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144339952), _splitParts(locationColumnEdit.EditValue - 1), 200, String.Empty, String.Empty) & CallerVerifier.GetString2(-1144066343)
                                         End If
                                     Else
-                                        If GridHelper.ValidateLookUpEdit(locationLookUp, String.Empty, False, False) Then
-                                            xcmd2 = xcmd2 & locationLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                        If GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then
+                                            xcmd2 = xcmd2 & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                         Else
                                             xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                         End If
@@ -485,11 +485,11 @@ Partial Public NotInheritable Class DataEntryForm3
                 Dim am As Integer
                 Try
                     If ItemsView.DataRowCount > 0 Then
-                        ProgressBarControl1.Properties.Step = 1
-                        ProgressBarControl1.Properties.PercentView = False
-                        ProgressBarControl1.Properties.Maximum = ItemsView.DataRowCount
-                        ProgressBarControl1.Properties.Minimum = 0
-                        ProgressBarControl1.EditValue = 0
+                        ProgressBar1.Properties.Step = 1
+                        ProgressBar1.Properties.PercentView = False
+                        ProgressBar1.Properties.Maximum = ItemsView.DataRowCount
+                        ProgressBar1.Properties.Minimum = 0
+                        ProgressBar1.EditValue = 0
                         Try
                             For i As Integer = 0 To ItemsView.DataRowCount - 1
                                 rowno = (i + 1).ToString & TranslationModule.Translate(CallerVerifier.GetString2(-1143120909))
@@ -511,8 +511,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                             _splitParts(z) = _splitParts(z).Trim()
                                         Next
                                     End If
-                                    ProgressBarControl1.PerformStep()
-                                    ProgressBarControl1.Update()
+                                    ProgressBar1.PerformStep()
+                                    ProgressBar1.Update()
                                     currentValueBox.Text = _splitParts(0)
                                     Refresh()
                                     xcmd = CallerVerifier.GetString2(-1143511310)
@@ -556,7 +556,7 @@ Partial Public NotInheritable Class DataEntryForm3
                                     If SearchBox.EditValue > 0 Then
                                         xcmd = xcmd & CallerVerifier.GetString2(-1143511124)
                                     End If
-                                    xcmd2 = warehouseLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144506512)
+                                    xcmd2 = LookUpEdit3.EditValue.ToString & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(dateEdit.Text) & CallerVerifier.GetString2(-1144506512)
                                     If autoCodeCheck.Checked = True Then
                                         lastCode = lastCode + 1
                                         xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144101247) & lastCode.ToString.PadLeft(CInt(codeDigitsEdit.EditValue), "0"c) & CallerVerifier.GetString2(-1144016215)
@@ -628,8 +628,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                     End If
                                     If unitColumnEdit.EditValue > 0 Then
                                         If _splitParts(unitColumnEdit.EditValue - 1).Length = 0 Then
-                                            If GridHelper.ValidateLookUpEdit(unitLookUp, String.Empty, False, False) Then
-                                                xcmd2 = xcmd2 & unitLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                            If GridHelper.ValidateLookUpEdit(LookUpEdit2, String.Empty, False, False) Then
+                                                xcmd2 = xcmd2 & LookUpEdit2.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                             Else
                                                 xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                             End If
@@ -637,16 +637,16 @@ Partial Public NotInheritable Class DataEntryForm3
                                             xcmd2 = xcmd2 & OleDbFindOrAddRecord(olecmd, CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144328328), _splitParts(unitColumnEdit.EditValue - 1), 50, String.Empty, String.Empty) & CallerVerifier.GetString2(-1144066343)
                                         End If
                                     Else
-                                        If GridHelper.ValidateLookUpEdit(unitLookUp, String.Empty, False, False) Then
-                                            xcmd2 = xcmd2 & unitLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                        If GridHelper.ValidateLookUpEdit(LookUpEdit2, String.Empty, False, False) Then
+                                            xcmd2 = xcmd2 & LookUpEdit2.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                         Else
                                             xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                         End If
                                     End If
                                     If locationColumnEdit.EditValue > 0 Then
                                         If _splitParts(locationColumnEdit.EditValue - 1).Length = 0 Then
-                                            If GridHelper.ValidateLookUpEdit(locationLookUp, String.Empty, False, False) Then
-                                                xcmd2 = xcmd2 & locationLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                            If GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then
+                                                xcmd2 = xcmd2 & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                             Else
                                                 xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                             End If
@@ -654,8 +654,8 @@ Partial Public NotInheritable Class DataEntryForm3
                                             xcmd2 = xcmd2 & OleDbFindOrAddRecord(olecmd, CallerVerifier.GetString2(-1144910256), CallerVerifier.GetString2(-1144339952), _splitParts(locationColumnEdit.EditValue - 1), 200, String.Empty, String.Empty) & CallerVerifier.GetString2(-1144066343)
                                         End If
                                     Else
-                                        If GridHelper.ValidateLookUpEdit(locationLookUp, String.Empty, False, False) Then
-                                            xcmd2 = xcmd2 & locationLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
+                                        If GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then
+                                            xcmd2 = xcmd2 & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144066343)
                                         Else
                                             xcmd2 = xcmd2 & CallerVerifier.GetString2(-1144185920)
                                         End If

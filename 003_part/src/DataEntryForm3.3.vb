@@ -15,7 +15,7 @@ Partial Public Class DataEntryForm3
             If recordId > 0 Then
                 Return recordId
             End If
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144101318)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144101318)
             command.CommandText = DataAccess.ControlTypeName
             command.ExecuteScalar()
             command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -36,7 +36,7 @@ Partial Public Class DataEntryForm3
             If recordId > 0 Then
                 Return recordId
             End If
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144101318)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144101318)
             command.CommandText = DataAccess.ControlTypeName
             command.ExecuteScalar()
             command.CommandText = CallerVerifier.GetString2(-1144349263)
@@ -65,7 +65,7 @@ Partial Public Class DataEntryForm3
             If keyValue = CallerVerifier.GetString2(-1144224437) Then
                 Return CallerVerifier.GetString2(-1144224437)
             End If
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144066343) & keyColumn & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144016215) & keyValue & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144066343) & keyColumn & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144016215) & keyValue & CallerVerifier.GetString2(-1144100262)
             command.CommandText = DataAccess.ControlTypeName
             command.ExecuteScalar()
             command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -89,7 +89,7 @@ Partial Public Class DataEntryForm3
             If keyValue = CallerVerifier.GetString2(-1144224437) Then
                 Return CallerVerifier.GetString2(-1144224437)
             End If
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144066343) & keyColumn & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTabPage, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144016215) & keyValue & CallerVerifier.GetString2(-1144100262)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & tableName & CallerVerifier.GetString2(-1144066716) & columnName & CallerVerifier.GetString2(-1144066343) & keyColumn & CallerVerifier.GetString2(-1144461203) & AppHelper.TruncateWithWarning(value, maxLength, HistoryView, fieldName, HistoryTab, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), formName) & CallerVerifier.GetString2(-1144016215) & keyValue & CallerVerifier.GetString2(-1144100262)
             command.CommandText = DataAccess.ControlTypeName
             command.ExecuteScalar()
             command.CommandText = CallerVerifier.GetString2(-1144349263)

@@ -129,7 +129,7 @@ Partial Public NotInheritable Class DataEntryForm3
         Me.ClearButton = New DevExpress.XtraEditors.SimpleButton()
         Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
         Me.MainTabs = New DevExpress.XtraTab.XtraTabControl()
-        Me.DetailsTab = New DevExpress.XtraTab.XtraTabPage()
+        Me.logTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.ItemsGrid = New DevExpress.XtraGrid.GridControl()
         Me.GridMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class DataEntryForm3
         CType(Me.TextEdit1_9.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MainTabs, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainTabs.SuspendLayout()
-        Me.DetailsTab.SuspendLayout()
+        Me.logTabPage.SuspendLayout()
         CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridMenu.SuspendLayout()
         CType(Me.ItemsView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1364,17 +1364,17 @@ Partial Public NotInheritable Class DataEntryForm3
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.MainTabs.Location = New System.Drawing.Point(8, 443)
         Me.MainTabs.Name = CallerVerifier.GetString2(-1144059658)
-        Me.MainTabs.SelectedTabPage = Me.DetailsTab
+        Me.MainTabs.SelectedTabPage = Me.logTabPage
         Me.MainTabs.Size = New System.Drawing.Size(860, 250)
         Me.MainTabs.TabIndex = 542
-        Me.MainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.DetailsTab, Me.HistoryTab})
+        Me.MainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.logTabPage, Me.HistoryTab})
         '
         'DetailsTab
         '
-        Me.DetailsTab.Controls.Add(Me.ItemsGrid)
-        Me.DetailsTab.Name = CallerVerifier.GetString2(-1143324362)
-        Me.DetailsTab.Size = New System.Drawing.Size(854, 222)
-        Me.DetailsTab.Text = CallerVerifier.GetString2(-1143324392)
+        Me.logTabPage.Controls.Add(Me.ItemsGrid)
+        Me.logTabPage.Name = CallerVerifier.GetString2(-1143324362)
+        Me.logTabPage.Size = New System.Drawing.Size(854, 222)
+        Me.logTabPage.Text = CallerVerifier.GetString2(-1143324392)
         '
         'ItemsGrid
         '
@@ -1662,7 +1662,7 @@ Partial Public NotInheritable Class DataEntryForm3
         CType(Me.TextEdit1_9.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MainTabs, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainTabs.ResumeLayout(False)
-        Me.DetailsTab.ResumeLayout(False)
+        Me.logTabPage.ResumeLayout(False)
         CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridMenu.ResumeLayout(False)
         CType(Me.ItemsView, System.ComponentModel.ISupportInitialize).EndInit()

@@ -3,7 +3,7 @@ Partial Public NotInheritable Class DataEntryForm3
 
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents CodeBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents descriptionColumnEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NameBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents AddressBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PhoneBox As DevExpress.XtraEditors.TextEdit
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents SearchBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SearchLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents MainTabs As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents logTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ItemsGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents ItemsView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents HistoryTab As DevExpress.XtraTab.XtraTabPage
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents EditMenuItem As ToolStripMenuItem
     Friend WithEvents ViewMenuItem As ToolStripMenuItem
     Friend WithEvents TotalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents RateBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents stageColumnEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label106 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton82 As DevExpress.XtraEditors.SimpleButton

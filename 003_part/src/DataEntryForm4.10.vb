@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 GridHelper.BindLookUpFromFile(GetCombo57, CStr(GetCombo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
                 GetCombo57.EditValue = FormLauncher.LineCount
                 GetCombo11.EditValue = DBNull.Value
-                SelectionGroup.Text = CallerVerifier.GetString2(-1143596768)
+                groupControl01.Text = CallerVerifier.GetString2(-1143596768)
                 ' Mode 2 builds the linked query from ColumnCount. With zero there is nothing to
                 ' link, so the list is emptied and the user is warned for 10 seconds.
                 If FormLauncher.ColumnCount = 0 Then
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 End If
                 GridHelper.BindLookUpFromFile(GetCombo57, CStr(GetCombo57.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
                 GridHelper.LoadLookUpValue(GetCombo57, CallerVerifier.GetString2(-1143590788))
-                SelectionGroup.Text = CallerVerifier.GetString2(-1143592348)
+                groupControl01.Text = CallerVerifier.GetString2(-1143592348)
                 ' Mode 3 builds the same linked query from LineCount instead. Zero empties the
                 ' list in the same way.
                 If FormLauncher.LineCount = 0 Then
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class DataEntryForm4
             GetTextBox24.EditValue = 0.0
             SecondAmountText.EditValue = 0.0
             ItemSearch.EditValue = DBNull.Value
-            ThirdSpinEdit.EditValue = 1
+            QuantitySpin.EditValue = 1
             NameText.EditValue = 0.0
             CodeText.EditValue = 0.0
             StatusLookUp.EditValue = DBNull.Value
@@ -124,8 +124,8 @@ Partial Public NotInheritable Class DataEntryForm4
             If startDateText = String.Empty Then StartDateEdit.DateTime = Today Else StartDateEdit.DateTime = Convert.ToDateTime(startDateText)
             If endDateText = String.Empty Then EndDateEdit.DateTime = Today Else EndDateEdit.DateTime = Convert.ToDateTime(endDateText)
             ' Weekday labels are set only after both dates are final.
-            StartDayLabel.Text = AppHelper.GetGreekWeekdayName(StartDateEdit.DateTime)
-            EndDayLabel.Text = AppHelper.GetGreekWeekdayName(EndDateEdit.DateTime)
+            Label26.Text = AppHelper.GetGreekWeekdayName(StartDateEdit.DateTime)
+            Label28.Text = AppHelper.GetGreekWeekdayName(EndDateEdit.DateTime)
             LoadPrimaryDirectionFromDb(Nothing, Nothing)
             ' This must follow the reset. In mode 3 it clears SourceLookUp and LinkedSearch again.
             SetControlStates(True)
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class DataEntryForm4
             GridHelper.LoadLookUpValue(SecondaryLookUp, CallerVerifier.GetString2(-1143590742))
             GridHelper.LoadLookUpValue(PrimaryLookUp, CallerVerifier.GetString2(-1143590721))
             GridHelper.LoadCheckEditValue(RememberCheck, CallerVerifier.GetString2(-1143590777))
-            GridHelper.LoadCheckEditValue(KeepCheck, CallerVerifier.GetString2(-1143590807))
+            GridHelper.LoadCheckEditValue(checkEdit02, CallerVerifier.GetString2(-1143590807))
             ' Saved memo text is applied only when the memo is still empty and the setting is not.
             If GetMemo51.Text.Length = 0 And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590510), String.Empty).ToString.Length > 0 Then GetMemo51.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590510), String.Empty))
             If GetMemo7.Text.Length = 0 And DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590553), String.Empty).ToString.Length > 0 Then GetMemo7.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143590553), String.Empty))
@@ -149,21 +149,21 @@ Partial Public NotInheritable Class DataEntryForm4
         ' The argument is overwritten here, so editability depends only on the mode: true in mode
         ' 3, false otherwise, whatever the caller passes.
         If ModeSelector.EditValue = 3 Then isEditable = True Else isEditable = False
-        RangePanel.Enabled = isEditable
+        HeaderPanel.Enabled = isEditable
         ' The linked search opens only in modes 2 and 3, and only when the second code character
         ' matches the configured value.
         If ModeSelector.EditValue > 1 And (CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506)) Then
             LinkedSearch.Enabled = True
-            LinkedSearchButton.Enabled = True
+            ShowListButton.Enabled = True
         Else
             LinkedSearch.Enabled = False
-            LinkedSearchButton.Enabled = False
+            ShowListButton.Enabled = False
         End If
         LinkCheck.Checked = isEditable
-        KeepCheck.Checked = isEditable
+        checkEdit02.Checked = isEditable
         SourceLookUp.Enabled = isEditable
-        SourceButton.Enabled = isEditable
-        SourceClearButton.Enabled = isEditable
+        Button37.Enabled = isEditable
+        Button38.Enabled = isEditable
         If isEditable Then
             SourceLookUp.EditValue = DBNull.Value
             LinkedSearch.EditValue = DBNull.Value

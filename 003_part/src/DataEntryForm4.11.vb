@@ -9,9 +9,9 @@ Partial Public NotInheritable Class DataEntryForm4
 
 #Region "Them, sua, xoa"
     Private Sub CopyEditValue(sender As Object, e As EventArgs)
-        CopyButton.Enabled = False
+        Button33.Enabled = False
         TaxText.EditValue = RemarksText.EditValue
-        CopyButton.Enabled = True
+        Button33.Enabled = True
     End Sub
 
     Private Sub DivideEditValues2(sender As Object, e As EventArgs)
@@ -274,12 +274,12 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' isLoaded is reused, so each number label is filled only when its own load
                 ' succeeds. A failed load leaves the label as it was.
                 isLoaded = Await DataImporter.RunFormWithOptionsAsync(Me, False, firstId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
-                If isLoaded Then FirstNumberLabel.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(firstId))
-                If SecondCheck.Checked Then
+                If isLoaded Then Label29.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(firstId))
+                If checkEdit03.Checked Then
                     StatusPanel.Text = CallerVerifier.GetString2(-1143593499)
                     Me.Refresh()
                     isLoaded = Await DataImporter.RunFormWithOptionsAsync(Me, False, secondId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
-                    If isLoaded Then SecondNumberLabel.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(secondId))
+                    If isLoaded Then Label32.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(secondId))
                 End If
                 Me.Refresh()
             End If
@@ -296,7 +296,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     FirstStatusImage.Image = ImageResources.GetBitmap1113()
                     Me.Refresh()
                 End If
-                If SecondCheck.Checked Then
+                If checkEdit03.Checked Then
                     StatusPanel.Text = CallerVerifier.GetString2(-1143593649)
                     ReportContext.PrintJobRunner.RunPrintJob(Me, secondId, False, False, True, Decimal.Zero, Decimal.Zero, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
                     SecondStatusImage.Image = ImageResources.GetBitmap1113()

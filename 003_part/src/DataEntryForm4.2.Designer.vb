@@ -2,27 +2,27 @@ Partial Public NotInheritable Class DataEntryForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents ShowListButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Button2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextBox3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox5 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Memo7 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents LookUp8 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GetButton14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTextBox52 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabel22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextBox30 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabel20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetMemo51 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents ItemSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents Grid9 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents Combo11 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents Spin13 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents Button14 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Group15 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Label23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LinkedRecordLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSpin59 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetButton37 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DispositionTypeGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetItemInfoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTextBox24 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label25 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label26 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox27 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox41 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label28 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label29 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox30 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Combo31 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTextBox3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLookUp54 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label32 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Button33 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LookUp34 As DevExpress.XtraEditors.SearchLookUpEdit
@@ -32,23 +32,23 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents Button38 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button39 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox41 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextBox42 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox44 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetDocumentEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label43 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox44 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox46 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label45 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextBox46 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox5 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label47 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LookUp48 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents Grid49 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents Label50 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Memo51 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents TextBox52 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetMemo7 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetMovementTypeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label53 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LookUp54 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents Grid55 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents Label56 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Combo57 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp34 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label58 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents PrimarySpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpin13 As DevExpress.XtraEditors.SpinEdit
 End Class

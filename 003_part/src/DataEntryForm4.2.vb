@@ -60,27 +60,27 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.ShowListButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.Button2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.TextBox3 = New DevExpress.XtraEditors.TextEdit()
-        Me.Label4 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox5 = New DevExpress.XtraEditors.TextEdit()
-        Me.Label6 = New DevExpress.XtraEditors.LabelControl()
-        Me.Memo7 = New DevExpress.XtraEditors.MemoEdit()
-        Me.LookUp8 = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.GetButton14 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetTextBox52 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLabel22 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetTextBox30 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLabel20 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetMemo51 = New DevExpress.XtraEditors.MemoEdit()
+        Me.ItemSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.Grid9 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.Combo11 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.Spin13 = New DevExpress.XtraEditors.SpinEdit()
-        Me.Button14 = New DevExpress.XtraEditors.SimpleButton()
-        Me.Group15 = New DevExpress.XtraEditors.GroupControl()
-        Me.Label23 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox24 = New DevExpress.XtraEditors.TextEdit()
+        Me.LinkedRecordLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSpin59 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetButton37 = New DevExpress.XtraEditors.SimpleButton()
+        Me.DispositionTypeGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.GetItemInfoLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetTextBox24 = New DevExpress.XtraEditors.TextEdit()
         Me.Label25 = New DevExpress.XtraEditors.LabelControl()
         Me.Label26 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox27 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox41 = New DevExpress.XtraEditors.TextEdit()
         Me.Label28 = New DevExpress.XtraEditors.LabelControl()
         Me.Label29 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox30 = New DevExpress.XtraEditors.TextEdit()
-        Me.Combo31 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextBox3 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUp54 = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label32 = New DevExpress.XtraEditors.LabelControl()
         Me.Button33 = New DevExpress.XtraEditors.SimpleButton()
         Me.LookUp34 = New DevExpress.XtraEditors.SearchLookUpEdit()
@@ -90,25 +90,25 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.Button38 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button39 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label40 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox41 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextBox42 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox44 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetDocumentEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label43 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox44 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox46 = New DevExpress.XtraEditors.TextEdit()
         Me.Label45 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextBox46 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox5 = New DevExpress.XtraEditors.TextEdit()
         Me.Label47 = New DevExpress.XtraEditors.LabelControl()
         Me.LookUp48 = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.Grid49 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.Label50 = New DevExpress.XtraEditors.LabelControl()
-        Me.Memo51 = New DevExpress.XtraEditors.MemoEdit()
-        Me.TextBox52 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetMemo7 = New DevExpress.XtraEditors.MemoEdit()
+        Me.GetMovementTypeEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label53 = New DevExpress.XtraEditors.LabelControl()
         Me.LookUp54 = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.Grid55 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.Label56 = New DevExpress.XtraEditors.LabelControl()
-        Me.Combo57 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp34 = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label58 = New DevExpress.XtraEditors.LabelControl()
-        Me.PrimarySpinEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin13 = New DevExpress.XtraEditors.SpinEdit()
         Me.SecondarySpinEdit = New DevExpress.XtraEditors.SpinEdit()
         Me.PrimaryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.SecondaryLookUp = New DevExpress.XtraEditors.LookUpEdit()
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.QuantitySpin = New DevExpress.XtraEditors.SpinEdit()
         Me.DetailsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.DetailsLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.CategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp8 = New DevExpress.XtraEditors.LookUpEdit()
         Me.RemarksText = New DevExpress.XtraEditors.TextEdit()
         Me.RemarksLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ReferenceText = New DevExpress.XtraEditors.TextEdit()
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.CommentLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FooterLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FooterNoteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.FooterPanel = New DevExpress.XtraEditors.PanelControl()
+        Me.StatusPanel = New DevExpress.XtraEditors.PanelControl()
         Me.FooterTitleLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CancelActionButton = New DevExpress.XtraEditors.SimpleButton()
         Me.StatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
@@ -177,9 +177,9 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.errorProvider = New DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider()
         Me.tabPage01 = New DevExpress.XtraTab.XtraTabPage()
         Me.label01 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit01 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp48 = New DevExpress.XtraEditors.LookUpEdit()
         Me.label02 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit02 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ModeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.simpleButton01 = New DevExpress.XtraEditors.SimpleButton()
         Me.searchLookUpEdit01 = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.gridView01 = New DevExpress.XtraGrid.Views.Grid.GridView()
@@ -198,15 +198,15 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.simpleButton07 = New DevExpress.XtraEditors.SimpleButton()
         Me.simpleButton08 = New DevExpress.XtraEditors.SimpleButton()
         Me.simpleButton09 = New DevExpress.XtraEditors.SimpleButton()
-        Me.dateEdit01 = New DevExpress.XtraEditors.DateEdit()
+        Me.FoDate_0 = New DevExpress.XtraEditors.DateEdit()
         Me.label08 = New DevExpress.XtraEditors.LabelControl()
-        Me.dateEdit02 = New DevExpress.XtraEditors.DateEdit()
+        Me.EditTime_StartFromDate = New DevExpress.XtraEditors.DateEdit()
         Me.label09 = New DevExpress.XtraEditors.LabelControl()
-        Me.checkEdit01 = New DevExpress.XtraEditors.CheckEdit()
+        Me.SecondAccountCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.groupControl01 = New DevExpress.XtraEditors.GroupControl()
         Me.label10 = New DevExpress.XtraEditors.LabelControl()
         Me.checkEdit02 = New DevExpress.XtraEditors.CheckEdit()
-        Me.textEdit01 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSpecialCode1Edit = New DevExpress.XtraEditors.TextEdit()
         Me.label11 = New DevExpress.XtraEditors.LabelControl()
         Me.label12 = New DevExpress.XtraEditors.LabelControl()
         Me.textEdit02 = New DevExpress.XtraEditors.TextEdit()
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.simpleButton10 = New DevExpress.XtraEditors.SimpleButton()
         Me.groupControl02 = New DevExpress.XtraEditors.GroupControl()
         Me.label14 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit03 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LinkedSearch = New DevExpress.XtraEditors.LookUpEdit()
         Me.label15 = New DevExpress.XtraEditors.LabelControl()
         Me.label16 = New DevExpress.XtraEditors.LabelControl()
         Me.label17 = New DevExpress.XtraEditors.LabelControl()
@@ -239,26 +239,26 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.SuspendLayout()
         Me.tabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tabPage01})
         Me.ShowListButton.Name = "ShowListButton"
-        Me.Button2.Name = "Button2"
-        Me.TextBox3.Name = "TextBox3"
-        Me.Label4.Name = "Label4"
-        Me.TextBox5.Name = "TextBox5"
-        Me.Label6.Name = "Label6"
-        Me.Memo7.Name = "Memo7"
-        Me.LookUp8.Name = "LookUp8"
-        Me.Combo11.Name = "Combo11"
-        Me.Spin13.Name = "Spin13"
-        Me.Button14.Name = "Button14"
-        Me.Group15.Name = "Group15"
-        Me.Label23.Name = "Label23"
-        Me.TextBox24.Name = "TextBox24"
+        Me.GetButton14.Name = "Button2"
+        Me.GetTextBox52.Name = "TextBox3"
+        Me.GetLabel22.Name = "Label4"
+        Me.GetTextBox30.Name = "TextBox5"
+        Me.GetLabel20.Name = "Label6"
+        Me.GetMemo51.Name = "Memo7"
+        Me.ItemSearchLookUp.Name = "LookUp8"
+        Me.LinkedRecordLookUp.Name = "Combo11"
+        Me.GetSpin59.Name = "Spin13"
+        Me.GetButton37.Name = "Button14"
+        Me.DispositionTypeGroup.Name = "Group15"
+        Me.GetItemInfoLabel.Name = "Label23"
+        Me.GetTextBox24.Name = "TextBox24"
         Me.Label25.Name = "Label25"
         Me.Label26.Name = "Label26"
-        Me.TextBox27.Name = "TextBox27"
+        Me.GetTextBox41.Name = "TextBox27"
         Me.Label28.Name = "Label28"
         Me.Label29.Name = "Label29"
-        Me.TextBox30.Name = "TextBox30"
-        Me.Combo31.Name = "Combo31"
+        Me.GetTextBox3.Name = "TextBox30"
+        Me.GetLookUp54.Name = "Combo31"
         Me.Label32.Name = "Label32"
         Me.Button33.Name = "Button33"
         Me.LookUp34.Name = "LookUp34"
@@ -267,23 +267,23 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.Button38.Name = "Button38"
         Me.Button39.Name = "Button39"
         Me.Label40.Name = "Label40"
-        Me.TextBox41.Name = "TextBox41"
-        Me.TextBox42.Name = "TextBox42"
+        Me.GetTextBox44.Name = "TextBox41"
+        Me.GetDocumentEdit.Name = "TextBox42"
         Me.Label43.Name = "Label43"
-        Me.TextBox44.Name = "TextBox44"
+        Me.GetTextBox46.Name = "TextBox44"
         Me.Label45.Name = "Label45"
-        Me.TextBox46.Name = "TextBox46"
+        Me.GetTextBox5.Name = "TextBox46"
         Me.Label47.Name = "Label47"
         Me.LookUp48.Name = "LookUp48"
         Me.Label50.Name = "Label50"
-        Me.Memo51.Name = "Memo51"
-        Me.TextBox52.Name = "TextBox52"
+        Me.GetMemo7.Name = "Memo51"
+        Me.GetMovementTypeEdit.Name = "TextBox52"
         Me.Label53.Name = "Label53"
         Me.LookUp54.Name = "LookUp54"
         Me.Label56.Name = "Label56"
-        Me.Combo57.Name = "Combo57"
+        Me.GetLookUp34.Name = "Combo57"
         Me.Label58.Name = "Label58"
-        Me.PrimarySpinEdit.Name = "PrimarySpinEdit"
+        Me.GetSpin13.Name = "PrimarySpinEdit"
         Me.SecondarySpinEdit.Name = "SecondarySpinEdit"
         Me.PrimaryLookUp.Name = "PrimaryLookUp"
         Me.SecondaryLookUp.Name = "SecondaryLookUp"
@@ -310,7 +310,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.QuantitySpin.Name = "QuantitySpin"
         Me.DetailsGroup.Name = "DetailsGroup"
         Me.DetailsLabel.Name = "DetailsLabel"
-        Me.CategoryLookUp.Name = "CategoryLookUp"
+        Me.GetLookUp8.Name = "CategoryLookUp"
         Me.RemarksText.Name = "RemarksText"
         Me.RemarksLabel.Name = "RemarksLabel"
         Me.ReferenceText.Name = "ReferenceText"
@@ -329,7 +329,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.CommentLabel.Name = "CommentLabel"
         Me.FooterLabel.Name = "FooterLabel"
         Me.FooterNoteLabel.Name = "FooterNoteLabel"
-        Me.FooterPanel.Name = "FooterPanel"
+        Me.StatusPanel.Name = "FooterPanel"
         Me.FooterTitleLabel.Name = "FooterTitleLabel"
         Me.CancelActionButton.Name = "CancelActionButton"
         Me.StatusLookUp.Name = "StatusLookUp"
@@ -348,9 +348,9 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.FormatLookUp.Name = "FormatLookUp"
         Me.FormatLabel.Name = "FormatLabel"
         Me.label01.Name = "label01"
-        Me.lookUpEdit01.Name = "lookUpEdit01"
+        Me.GetLookUp48.Name = "lookUpEdit01"
         Me.label02.Name = "label02"
-        Me.lookUpEdit02.Name = "lookUpEdit02"
+        Me.ModeLookUp.Name = "lookUpEdit02"
         Me.simpleButton01.Name = "simpleButton01"
         Me.searchLookUpEdit01.Name = "searchLookUpEdit01"
         Me.simpleButton02.Name = "simpleButton02"
@@ -367,15 +367,15 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.simpleButton07.Name = "simpleButton07"
         Me.simpleButton08.Name = "simpleButton08"
         Me.simpleButton09.Name = "simpleButton09"
-        Me.dateEdit01.Name = "dateEdit01"
+        Me.FoDate_0.Name = "dateEdit01"
         Me.label08.Name = "label08"
-        Me.dateEdit02.Name = "dateEdit02"
+        Me.EditTime_StartFromDate.Name = "dateEdit02"
         Me.label09.Name = "label09"
-        Me.checkEdit01.Name = "checkEdit01"
+        Me.SecondAccountCheck.Name = "checkEdit01"
         Me.groupControl01.Name = "groupControl01"
         Me.label10.Name = "label10"
         Me.checkEdit02.Name = "checkEdit02"
-        Me.textEdit01.Name = "textEdit01"
+        Me.GetSpecialCode1Edit.Name = "textEdit01"
         Me.label11.Name = "label11"
         Me.label12.Name = "label12"
         Me.textEdit02.Name = "textEdit02"
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.simpleButton10.Name = "simpleButton10"
         Me.groupControl02.Name = "groupControl02"
         Me.label14.Name = "label14"
-        Me.lookUpEdit03.Name = "lookUpEdit03"
+        Me.LinkedSearch.Name = "lookUpEdit03"
         Me.label15.Name = "label15"
         Me.label16.Name = "label16"
         Me.label17.Name = "label17"
@@ -408,31 +408,31 @@ Partial Public NotInheritable Class DataEntryForm4
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.ShowListButton, Me.Button2, Me.TextBox3, Me.Label4, Me.TextBox5, Me.Label6, _
-            Me.Memo7, Me.LookUp8, Me.Combo11, Me.Spin13, Me.Button14, Me.Group15, _
-            Me.Label23, Me.TextBox24, Me.Label25, Me.Label26, Me.TextBox27, Me.Label28, _
-            Me.Label29, Me.TextBox30, Me.Combo31, Me.Label32, Me.Button33, Me.LookUp34, _
-            Me.Label36, Me.Button37, Me.Button38, Me.Button39, Me.Label40, Me.TextBox41, _
-            Me.TextBox42, Me.Label43, Me.TextBox44, Me.Label45, Me.TextBox46, Me.Label47, _
-            Me.LookUp48, Me.Label50, Me.Memo51, Me.TextBox52, Me.Label53, Me.LookUp54, _
-            Me.Label56, Me.Combo57, Me.Label58, Me.PrimarySpinEdit, Me.SecondarySpinEdit, Me.PrimaryLookUp, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.ShowListButton, Me.GetButton14, Me.GetTextBox52, Me.GetLabel22, Me.GetTextBox30, Me.GetLabel20, _
+            Me.GetMemo51, Me.ItemSearchLookUp, Me.LinkedRecordLookUp, Me.GetSpin59, Me.GetButton37, Me.DispositionTypeGroup, _
+            Me.GetItemInfoLabel, Me.GetTextBox24, Me.Label25, Me.Label26, Me.GetTextBox41, Me.Label28, _
+            Me.Label29, Me.GetTextBox3, Me.GetLookUp54, Me.Label32, Me.Button33, Me.LookUp34, _
+            Me.Label36, Me.Button37, Me.Button38, Me.Button39, Me.Label40, Me.GetTextBox44, _
+            Me.GetDocumentEdit, Me.Label43, Me.GetTextBox46, Me.Label45, Me.GetTextBox5, Me.Label47, _
+            Me.LookUp48, Me.Label50, Me.GetMemo7, Me.GetMovementTypeEdit, Me.Label53, Me.LookUp54, _
+            Me.Label56, Me.GetLookUp34, Me.Label58, Me.GetSpin13, Me.SecondarySpinEdit, Me.PrimaryLookUp, _
             Me.SecondaryLookUp, Me.FirstLabel, Me.SecondLabel, Me.StartDate, Me.StartDateLabel, Me.StartTime, _
             Me.StartTimeLabel, Me.EndLabel, Me.EndDateLabel, Me.TimeLabel, Me.NameText, Me.NameLabel, _
             Me.CodeLabel, Me.CodeText, Me.DescriptionLabel, Me.OkButton, Me.SearchText, Me.SearchLabel, _
             Me.FilterText, Me.ItemSearch, Me.ItemLabel, Me.QuantitySpin, Me.DetailsGroup, Me.DetailsLabel, _
-            Me.CategoryLookUp, Me.RemarksText, Me.RemarksLabel, Me.ReferenceText, Me.ReferenceLabel, Me.ExtraText, _
+            Me.GetLookUp8, Me.RemarksText, Me.RemarksLabel, Me.ReferenceText, Me.ReferenceLabel, Me.ExtraText, _
             Me.ExtraLabel, Me.NoteLabel, Me.NoteText, Me.TotalText, Me.TaxText, Me.TaxLabel, _
             Me.UnitLookUp, Me.UnitLabel, Me.CurrencyLookUp, Me.CommentMemo, Me.CommentLabel, Me.FooterLabel, _
-            Me.FooterNoteLabel, Me.FooterPanel, Me.FooterTitleLabel, Me.CancelActionButton, Me.StatusLookUp, Me.StatusLabel, _
+            Me.FooterNoteLabel, Me.StatusPanel, Me.FooterTitleLabel, Me.CancelActionButton, Me.StatusLookUp, Me.StatusLabel, _
             Me.ButtonPanel, Me.HeaderPanel, Me.BodyPanel, Me.SidePanel, Me.SaveButton, Me.PrintButton, _
             Me.ExportButton, Me.ExportLabel, Me.PathText, Me.PathLabel, Me.FileNameText, Me.FormatLookUp, _
-            Me.FormatLabel, Me.label01, Me.lookUpEdit01, Me.label02, Me.lookUpEdit02, Me.simpleButton01, _
+            Me.FormatLabel, Me.label01, Me.GetLookUp48, Me.label02, Me.ModeLookUp, Me.simpleButton01, _
             Me.searchLookUpEdit01, Me.simpleButton02, Me.label03, Me.simpleButton03, Me.searchLookUpEdit02, Me.simpleButton04, _
             Me.label04, Me.simpleButton05, Me.label05, Me.label06, Me.label07, Me.simpleButton06, _
-            Me.simpleButton07, Me.simpleButton08, Me.simpleButton09, Me.dateEdit01, Me.label08, Me.dateEdit02, _
-            Me.label09, Me.checkEdit01, Me.groupControl01, Me.label10, Me.checkEdit02, Me.textEdit01, _
+            Me.simpleButton07, Me.simpleButton08, Me.simpleButton09, Me.FoDate_0, Me.label08, Me.EditTime_StartFromDate, _
+            Me.label09, Me.SecondAccountCheck, Me.groupControl01, Me.label10, Me.checkEdit02, Me.GetSpecialCode1Edit, _
             Me.label11, Me.label12, Me.textEdit02, Me.pictureEdit01, Me.label13, Me.checkEdit03, _
-            Me.pictureEdit02, Me.simpleButton10, Me.groupControl02, Me.label14, Me.lookUpEdit03, Me.label15, _
+            Me.pictureEdit02, Me.simpleButton10, Me.groupControl02, Me.label14, Me.LinkedSearch, Me.label15, _
             Me.label16, Me.label17, Me.label18, Me.textEdit03, Me.label19, Me.label20, _
             Me.textEdit04, Me.label21, Me.simpleButton11, Me.searchLookUpEdit03, Me.label22, Me.simpleButton12, _
             Me._label27, Me._label30, Me._label31, Me._label33, Me.tabControl})

@@ -28,7 +28,7 @@ Partial Class DataEntryForm4
     Friend WithEvents QuantitySpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents DetailsLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp8 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RemarksText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RemarksLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ReferenceText As DevExpress.XtraEditors.TextEdit
@@ -47,7 +47,7 @@ Partial Class DataEntryForm4
     Friend WithEvents CommentLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterNoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FooterPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StatusPanel As DevExpress.XtraEditors.PanelControl
     Friend WithEvents FooterTitleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CancelActionButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents StatusLookUp As DevExpress.XtraEditors.LookUpEdit

@@ -142,8 +142,8 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub ClearFields()
         TransactionNumberText().Text = String.Empty
         DescriptionText().Text = String.Empty
-        DeductionFilePicture().Image = ImageResources.GetBitmap0142()
-        DebitCreditPicture().Image = ImageResources.GetBitmap0142()
+        pictureEdit01().Image = ImageResources.GetBitmap0142()
+        pictureEdit02().Image = ImageResources.GetBitmap0142()
     End Sub
 
 End Class

@@ -43,7 +43,7 @@ Partial Public Class DataEntryForm4
                 End If
             End If
 
-            ActionPanel.Enabled = False
+            ButtonPanel.Enabled = False
 
             If ValidateInput() = False Then Exit Sub
 
@@ -228,7 +228,7 @@ Partial Public Class DataEntryForm4
                                     End If
                                 End If
                                 If GridHelper.ValidateSearchLookUpEdit(ItemSearch, String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, row, SearchText.Text, FilterText.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(ThirdSpinEdit.EditValue)), NameText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(ThirdLabel.Text)), 0, bolidakilerivar)
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, row, SearchText.Text, FilterText.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(QuantitySpin.EditValue)), NameText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Label25.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut.CommandText = hareketSorgu
                                         sqlKomut.ExecuteNonQuery()
@@ -725,7 +725,7 @@ Partial Public Class DataEntryForm4
                                     End If
                                 End If
                                 If GridHelper.ValidateSearchLookUpEdit(ItemSearch, String.Empty, False, False) Then
-                                    hareketSorgu = FormatReceiptLine(_firstRecordId, row, SearchText.Text, FilterText.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(ThirdSpinEdit.EditValue)), NameText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(ThirdLabel.Text)), 0, bolidakilerivar)
+                                    hareketSorgu = FormatReceiptLine(_firstRecordId, row, SearchText.Text, FilterText.Text, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(QuantitySpin.EditValue)), NameText.EditValue, Convert.ToDecimal(AppHelper.NormalizeDecimalComma(Label25.Text)), 0, bolidakilerivar)
                                     If hareketSorgu.Length > 0 Then
                                         sqlKomut2.CommandText = hareketSorgu
                                         sqlKomut2.ExecuteNonQuery()
@@ -1074,7 +1074,7 @@ Partial Public Class DataEntryForm4
                 End If
 
             Else
-                ActionPanel.Enabled = True
+                ButtonPanel.Enabled = True
 
             End If
 
@@ -1082,7 +1082,7 @@ Partial Public Class DataEntryForm4
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144297171) & ex.Message.ToString, 10000)
 
         Finally
-            ActionPanel.Enabled = True
+            ButtonPanel.Enabled = True
         End Try
     End Sub
 End Class

@@ -264,7 +264,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub LoadRecord(sender As Object, e As EventArgs)
         ' GetGroup15 is locked while a part is picked and unlocked when the pick is cleared.
         If GridHelper.ValidateSearchLookUpEdit(GridLookUpEdit_PartName, String.Empty, False, False) Then
-            GetGroup15.Enabled = False
+            groupControl02.Enabled = False
             Try
                 ' The id passes through CInt before it is joined into the query, so only digits
                 ' and sign reach the SQL text.
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143596827) + ex.Message.ToString(), 10000)
             End Try
         Else
-            GetGroup15.Enabled = True
+            groupControl02.Enabled = True
         End If
     End Sub
 
@@ -425,12 +425,12 @@ Partial Public NotInheritable Class DataEntryForm4
                     EditStatus = True
                     DetailsGroup.Enabled = True
                     GetCombo31.Enabled = False
-                    SelectionEdit.Enabled = False
+                    NoteText.Enabled = False
                 Else
                     EditStatus = False
                     DetailsGroup.Enabled = False
                     GetCombo31.Enabled = True
-                    SelectionEdit.Enabled = True
+                    NoteText.Enabled = True
                 End If
             End If
         Catch ex As Exception

@@ -5,9 +5,9 @@ Partial NotInheritable Class DataEntryForm4
     Friend WithEvents errorProvider As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
     Friend WithEvents tabPage01 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents label01 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit01 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp48 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents label02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit02 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ModeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents simpleButton01 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents searchLookUpEdit01 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents gridView01 As DevExpress.XtraGrid.Views.Grid.GridView
@@ -26,15 +26,15 @@ Partial NotInheritable Class DataEntryForm4
     Friend WithEvents simpleButton07 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton08 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton09 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents dateEdit01 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents FoDate_0 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents label08 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents dateEdit02 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents EditTime_StartFromDate As DevExpress.XtraEditors.DateEdit
     Friend WithEvents label09 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents checkEdit01 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SecondAccountCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents groupControl01 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents label10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents checkEdit02 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents textEdit01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSpecialCode1Edit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents textEdit02 As DevExpress.XtraEditors.TextEdit
@@ -45,7 +45,7 @@ Partial NotInheritable Class DataEntryForm4
     Friend WithEvents simpleButton10 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents groupControl02 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents label14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit03 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LinkedSearch As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents label15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label16 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label17 As DevExpress.XtraEditors.LabelControl

@@ -42,7 +42,7 @@ Partial Public NotInheritable Class DataEntryForm5
             ' _isDirty is set before this guard, so the form is marked changed even when loading,
             ' a running calculation or BarCheckItem164 stops the recalculation. Exit Sub inside
             ' Try still runs Finally, so the status icon is refreshed on every call.
-            If _isLoading Or _isCalculating Or BarCheckItem164.Checked = True Then Exit Sub
+            If _isLoading Or _isCalculating Or checkEdit6.Checked = True Then Exit Sub
             ' Raised before the price boxes are written, so a handler that these writes raise
             ' again sees the flag and skips recalculating.
             _isCalculating = True
@@ -71,7 +71,7 @@ Partial Public NotInheritable Class DataEntryForm5
         _isDirty = True
 
         Try
-            If _isLoading Or _isCalculating Or BarCheckItem164.Checked = True Then Exit Sub
+            If _isLoading Or _isCalculating Or checkEdit6.Checked = True Then Exit Sub
             _isCalculating = True
             If Convert.ToDecimal(SeventhTextEdit.Text) > 0 Then DateBox.Text = Convert.ToDecimal(SeventhTextEdit.Text + (SeventhTextEdit.Text * (NoteBox.Text / 100))).ToString(CallerVerifier.GetString2(-1144199916) + String.Empty.PadLeft(4, CChar("0")))
             AmountBox.Text = Convert.ToDecimal(DateBox.Text + (DateBox.Text * (SecondLookUp.GetColumnValue(ExportHelper.GetDatabaseProviderName()) / 100))).ToString(CallerVerifier.GetString2(-1144199916) + String.Empty.PadLeft(4, CChar("0")))
@@ -153,10 +153,10 @@ Partial Public NotInheritable Class DataEntryForm5
         _isDirty = True
         If File.Exists(TextEdit52.Text) = True Then
             ' Image.FromFile keeps the file open while the image is in use.
-            PictureEdit17.Image = Image.FromFile(TextEdit52.Text)
+            textEdit27.Image = Image.FromFile(TextEdit52.Text)
         Else
             ' A missing file or an empty path clears the preview.
-            PictureEdit17.Image = Nothing
+            textEdit27.Image = Nothing
         End If
     End Sub
 
@@ -284,8 +284,8 @@ Partial Public NotInheritable Class DataEntryForm5
     Private Sub OpenItemSelector(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144193212)) Then
-                Dim recordId As Integer = DataAccess2.ToIntOrDefault(ItemSelectorLookUp.EditValue, -1)
-                Dim f As RecordGridForm44 = New RecordGridForm44(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(recordId), True, True, True, ItemSelectorLookUp)
+                Dim recordId As Integer = DataAccess2.ToIntOrDefault(_lookUp3.EditValue, -1)
+                Dim f As RecordGridForm44 = New RecordGridForm44(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(recordId), True, True, True, _lookUp3)
                 Me.AddOwnedForm(f)
                 f.Show()
             End If
@@ -391,10 +391,10 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
     Private Sub ToggleGlyph(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
-        If ToggleCheckItem.Checked Then
-            ToggleCheckItem.Glyph = ImageResources.GetBitmap0052()
+        If checkEdit5.Checked Then
+            checkEdit5.Glyph = ImageResources.GetBitmap0052()
         Else
-            ToggleCheckItem.Glyph = ImageResources.GetBitmap0042()
+            checkEdit5.Glyph = ImageResources.GetBitmap0042()
         End If
         ' The glyph is updated from Checked before the state is applied.
         ApplyToggleState()
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
             ' With BarCheckItem164 checked, the price handlers do no calculation, so both
             ' percentages are simply zeroed.
-            If BarCheckItem164.Checked Then
+            If checkEdit6.Checked Then
                 NoteBox.EditValue = 0
                 RemarkBox.EditValue = 0
             Else

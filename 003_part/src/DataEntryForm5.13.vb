@@ -59,7 +59,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
         ' Image.FromFile keeps the file locked while the image is alive. A file that exists but
         ' cannot be decoded makes it throw, and nothing in this handler catches that.
-        If File.Exists(GetTextEdit9.Text) Then GetPictureEdit1.Image = Image.FromFile(GetTextEdit9.Text) Else GetPictureEdit1.Image = Nothing
+        If File.Exists(GetTextEdit9.Text) Then FourthTextEdit.Image = Image.FromFile(GetTextEdit9.Text) Else FourthTextEdit.Image = Nothing
 
     End Sub
 
@@ -224,8 +224,8 @@ Partial Public NotInheritable Class DataEntryForm5
 
         Try
             If _autoFillEnabled = True Then
-                MainCopyEdit1.Text = MainTextEdit.Text
-                MainCopyEdit2.Text = MainTextEdit.Text
+                textEdit30.Text = MainTextEdit.Text
+                textEdit31.Text = MainTextEdit.Text
             End If
         Catch
         End Try
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class DataEntryForm5
             ' TitleCopyEdit is overwritten together with it.
             If (_autoFillEnabled And TitleTextEdit.Text = String.Empty) Then
                 TitleTextEdit.Text = SecondTextEdit.Text
-                TitleCopyEdit.Text = SecondTextEdit.Text
+                textEdit32.Text = SecondTextEdit.Text
             End If
         Catch
         End Try
@@ -256,8 +256,8 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144209128)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(TaxClassLookUp.EditValue, -1)
-                Dim taxClassForm As New TaxClassForm(CallerVerifier.GetString2(-1144250294), String.Empty, id, True, True, True, TaxClassLookUp)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(_lookUp4.EditValue, -1)
+                Dim taxClassForm As New TaxClassForm(CallerVerifier.GetString2(-1144250294), String.Empty, id, True, True, True, _lookUp4)
                 ' As an owned form, the child stays in front of this window and closes and
                 ' minimizes with it.
                 Me.AddOwnedForm(taxClassForm)
@@ -278,8 +278,8 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208664)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(LengthClassLookUp.EditValue, -1)
-                Dim lengthClassForm As New LengthClassForm(CallerVerifier.GetString2(-1144234065), String.Empty, id, True, True, True, LengthClassLookUp, Nothing)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(_lookUp9.EditValue, -1)
+                Dim lengthClassForm As New LengthClassForm(CallerVerifier.GetString2(-1144234065), String.Empty, id, True, True, True, _lookUp9, Nothing)
                 Me.AddOwnedForm(lengthClassForm)
                 lengthClassForm.Show()
             End If
@@ -297,8 +297,8 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208643)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(EntryLookUp.EditValue, -1)
-                Dim entryForm As New EntryGridForm(CallerVerifier.GetString2(-1144101327), String.Empty, id, True, True, True, EntryLookUp, Nothing)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(_lookUp10.EditValue, -1)
+                Dim entryForm As New EntryGridForm(CallerVerifier.GetString2(-1144101327), String.Empty, id, True, True, True, _lookUp10, Nothing)
                 Me.AddOwnedForm(entryForm)
                 entryForm.Show()
             End If
@@ -316,8 +316,8 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208700)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(WeightClassLookUp.EditValue, -1)
-                Dim weightClassForm As New WeightClassForm(CallerVerifier.GetString2(-1144234482), String.Empty, id, True, True, True, WeightClassLookUp, Nothing)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(_lookUp11.EditValue, -1)
+                Dim weightClassForm As New WeightClassForm(CallerVerifier.GetString2(-1144234482), String.Empty, id, True, True, True, _lookUp11, Nothing)
                 Me.AddOwnedForm(weightClassForm)
                 weightClassForm.Show()
 
@@ -535,7 +535,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
         ' IIf evaluates both branches. Only DBNull is replaced by 0, and a Nothing value is passed
         ' through as is.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144208146)), CallerVerifier.GetString2(-1144256192), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144208175)), LookupDialogEdit, 350, 600, IIf(IsDBNull(LookupDialogEdit.EditValue), 0, LookupDialogEdit.EditValue), Nothing, 85)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144208146)), CallerVerifier.GetString2(-1144256192), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144208175)), textEdit24, 350, 600, IIf(IsDBNull(textEdit24.EditValue), 0, textEdit24.EditValue), Nothing, 85)
 
     End Sub
 
@@ -648,7 +648,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
         Try
             ' If the conversion throws, SpelledTextEdit keeps its previous text.
-            SpelledTextEdit.Text = NumberToWords.SpellOutDigits(SecondTextEdit.Text)
+            textEdit33.Text = NumberToWords.SpellOutDigits(SecondTextEdit.Text)
 
         Catch
         End Try
@@ -674,8 +674,8 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207912)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(RecordGridLookUp.EditValue, -1)
-                Dim gridForm As New RecordGridForm38(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, RecordGridLookUp, Nothing)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(_lookUp12.EditValue, -1)
+                Dim gridForm As New RecordGridForm38(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, _lookUp12, Nothing)
                 Me.AddOwnedForm(gridForm)
                 gridForm.Show()
 
@@ -797,9 +797,9 @@ Partial Public NotInheritable Class DataEntryForm5
 
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208019)) = False Then
-                Dim id As Integer = DataAccess2.ToIntOrDefault(PageLookUp.EditValue, -1)
+                Dim id As Integer = DataAccess2.ToIntOrDefault(_lookUp25.EditValue, -1)
                 ' As in OpenAnuForm, the id is passed as text, so the fallback becomes "-1".
-                Dim pageForm As New PageListForm(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(id), True, True, True, PageLookUp, Nothing)
+                Dim pageForm As New PageListForm(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(id), True, True, True, _lookUp25, Nothing)
                 Me.AddOwnedForm(pageForm)
                 pageForm.Show()
 

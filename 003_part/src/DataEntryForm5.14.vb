@@ -17,8 +17,8 @@ Partial Public Class DataEntryForm5
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208019)) = True Then Exit Sub
             ' ToIntOrDefault falls back to -1 when the lookup holds no usable value, so an empty
             ' lookup passes "-1" as the selected key.
-            Dim selectedId As Integer = DataAccess2.ToIntOrDefault(ParentLookup.EditValue, -1)
-            Dim F As New PageListForm(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(selectedId), True, True, True, ParentLookup, Nothing)
+            Dim selectedId As Integer = DataAccess2.ToIntOrDefault(_lookUp26.EditValue, -1)
+            Dim F As New PageListForm(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(selectedId), True, True, True, _lookUp26, Nothing)
             ' An owned window is closed and minimized together with this form and stays above it.
             Me.AddOwnedForm(F)
             F.Show()
@@ -141,7 +141,7 @@ Partial Public Class DataEntryForm5
     ''' </summary>
     Private Sub SaveCurrentRecord2(sender As Object, e As ItemClickEventArgs)
         Try
-            If Not PublishCheck.Checked Then
+            If Not checkEdit7.Checked Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144252708), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -418,7 +418,7 @@ Partial Public Class DataEntryForm5
             ' A base of zero or less leaves the target unchanged. Text that does not parse in the
             ' current culture throws, and the target keeps its old value.
             If Convert.ToDecimal(CodeBox.Text) > 0 Then
-                GetTextEdit7.Text = Convert.ToDecimal(CDbl(CodeBox.Text) + CDbl(CodeBox.Text) * (CDbl(TextInput3.Text) / 100)).ToString(CallerVerifier.GetString2(-1144199916) & String.Empty.PadLeft(4, "0"c))
+                textEdit25.Text = Convert.ToDecimal(CDbl(CodeBox.Text) + CDbl(CodeBox.Text) * (CDbl(TextInput3.Text) / 100)).ToString(CallerVerifier.GetString2(-1144199916) & String.Empty.PadLeft(4, "0"c))
             End If
         Catch ex As Exception
         End Try
@@ -499,7 +499,7 @@ Partial Public Class DataEntryForm5
     Private Sub ProcessItemAndReload(sender As Object, e As ItemClickEventArgs)
         Try
             If _currentId > 0 Then
-                ProcessButton.Enabled = False
+                GetActionButton1.Enabled = False
                 Dim newId As Integer = ExportHelper.SaveWithTransaction(_currentId)
                 ' A non-positive result means nothing is opened and no message is shown.
                 If newId > 0 Then
@@ -509,7 +509,7 @@ Partial Public Class DataEntryForm5
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString())
         Finally
-            ProcessButton.Enabled = True
+            GetActionButton1.Enabled = True
         End Try
     End Sub
 
@@ -538,7 +538,7 @@ Partial Public Class DataEntryForm5
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ExportHelper.SendNotice(_currentId)
             DataAccess2.ExecuteWithStatus(CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144207184) & _currentId.ToString & CallerVerifier.GetString2(-1144100262), 30, False, True, True)
-            GetTextEdit8.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
+            textEdit28.EditValue = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144207669) & _currentId.ToString & CallerVerifier.GetString2(-1144100262))
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally

@@ -35,9 +35,9 @@ Partial NotInheritable Class DataEntryForm5
     Friend WithEvents GetCaptionLabel6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetBarButton10 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents GetTabPage2 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GetImageBox1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PreviewPicture As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents GetActionButton5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTextField2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TitleTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetCaptionLabel7 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetLookUpField4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents GetActionButton6 As DevExpress.XtraEditors.SimpleButton

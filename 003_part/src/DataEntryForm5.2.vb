@@ -123,9 +123,9 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.GetCaptionLabel6 = New DevExpress.XtraEditors.LabelControl()
         Me.GetBarButton10 = New DevExpress.XtraBars.BarButtonItem()
         Me.GetTabPage2 = New DevExpress.XtraTab.XtraTabPage()
-        Me.GetImageBox1 = New DevExpress.XtraEditors.PictureEdit()
+        Me.PreviewPicture = New DevExpress.XtraEditors.PictureEdit()
         Me.GetActionButton5 = New DevExpress.XtraEditors.SimpleButton()
-        Me.GetTextField2 = New DevExpress.XtraEditors.TextEdit()
+        Me.TitleTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.GetCaptionLabel7 = New DevExpress.XtraEditors.LabelControl()
         Me.GetLookUpField4 = New DevExpress.XtraEditors.LookUpEdit()
         Me.GetActionButton6 = New DevExpress.XtraEditors.SimpleButton()
@@ -144,19 +144,19 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.group3 = New DevExpress.XtraEditors.GroupControl()
         Me.label36 = New DevExpress.XtraEditors.LabelControl()
         Me.label37 = New DevExpress.XtraEditors.LabelControl()
-        Me.checkEdit3 = New DevExpress.XtraEditors.CheckEdit()
-        Me.textEdit22 = New DevExpress.XtraEditors.TextEdit()
+        Me.KeepMarginCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetTextEdit9 = New DevExpress.XtraEditors.TextEdit()
         Me.label38 = New DevExpress.XtraEditors.LabelControl()
         Me.label39 = New DevExpress.XtraEditors.LabelControl()
-        Me.checkEdit4 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit1 = New DevExpress.XtraEditors.CheckEdit()
         Me.barSub5 = New DevExpress.XtraBars.BarSubItem()
         Me.barButton24 = New DevExpress.XtraBars.BarButtonItem()
         Me.label40 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit23 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit52 = New DevExpress.XtraEditors.TextEdit()
         Me.checkEdit5 = New DevExpress.XtraEditors.CheckEdit()
         Me.barSub6 = New DevExpress.XtraBars.BarSubItem()
         Me.barButton25 = New DevExpress.XtraBars.BarButtonItem()
-        Me.lookUp13 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.button23 = New DevExpress.XtraEditors.SimpleButton()
         Me.label41 = New DevExpress.XtraEditors.LabelControl()
         Me.checkEdit6 = New DevExpress.XtraEditors.CheckEdit()
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.button24 = New DevExpress.XtraEditors.SimpleButton()
         Me.checkEdit7 = New DevExpress.XtraEditors.CheckEdit()
         Me.label44 = New DevExpress.XtraEditors.LabelControl()
-        Me.searchLookUp1 = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.ExportSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.gridView3 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.button25 = New DevExpress.XtraEditors.SimpleButton()
         Me.barButton26 = New DevExpress.XtraBars.BarButtonItem()
@@ -178,10 +178,10 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.checkEdit9 = New DevExpress.XtraEditors.CheckEdit()
         Me.checkEdit10 = New DevExpress.XtraEditors.CheckEdit()
         Me.tabPage6 = New DevExpress.XtraTab.XtraTabPage()
-        Me.lookUp14 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RecordEditorLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.button26 = New DevExpress.XtraEditors.SimpleButton()
         Me.label45 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUp15 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
         Me.button27 = New DevExpress.XtraEditors.SimpleButton()
         Me.label46 = New DevExpress.XtraEditors.LabelControl()
         Me.lookUp16 = New DevExpress.XtraEditors.LookUpEdit()
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class DataEntryForm5
         Me._button37 = New DevExpress.XtraEditors.SimpleButton()
         Me._label81 = New DevExpress.XtraEditors.LabelControl()
         Me._button38 = New DevExpress.XtraEditors.SimpleButton()
-        Me._searchLookUp2 = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.FolderSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me._gridView4 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._button39 = New DevExpress.XtraEditors.SimpleButton()
         Me.BarButtonItem27 = New DevExpress.XtraBars.BarButtonItem()
@@ -680,9 +680,9 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.GetLookUpField3.Name = "GetLookUpField3"
         Me.GetTextField1.Name = "GetTextField1"
         Me.GetCaptionLabel6.Name = "GetCaptionLabel6"
-        Me.GetImageBox1.Name = "GetImageBox1"
+        Me.PreviewPicture.Name = "GetImageBox1"
         Me.GetActionButton5.Name = "GetActionButton5"
-        Me.GetTextField2.Name = "GetTextField2"
+        Me.TitleTextEdit.Name = "GetTextField2"
         Me.GetCaptionLabel7.Name = "GetCaptionLabel7"
         Me.GetLookUpField4.Name = "GetLookUpField4"
         Me.GetActionButton6.Name = "GetActionButton6"
@@ -701,15 +701,15 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.group3.Name = "group3"
         Me.label36.Name = "label36"
         Me.label37.Name = "label37"
-        Me.checkEdit3.Name = "checkEdit3"
-        Me.textEdit22.Name = "textEdit22"
+        Me.KeepMarginCheck.Name = "checkEdit3"
+        Me.GetTextEdit9.Name = "textEdit22"
         Me.label38.Name = "label38"
         Me.label39.Name = "label39"
-        Me.checkEdit4.Name = "checkEdit4"
+        Me.GetCheckEdit1.Name = "checkEdit4"
         Me.label40.Name = "label40"
-        Me.textEdit23.Name = "textEdit23"
+        Me.TextEdit52.Name = "textEdit23"
         Me.checkEdit5.Name = "checkEdit5"
-        Me.lookUp13.Name = "lookUp13"
+        Me.GetLookUpEdit1.Name = "lookUp13"
         Me.button23.Name = "button23"
         Me.label41.Name = "label41"
         Me.checkEdit6.Name = "checkEdit6"
@@ -720,15 +720,15 @@ Partial Public NotInheritable Class DataEntryForm5
         Me.button24.Name = "button24"
         Me.checkEdit7.Name = "checkEdit7"
         Me.label44.Name = "label44"
-        Me.searchLookUp1.Name = "searchLookUp1"
+        Me.ExportSearchLookUp.Name = "searchLookUp1"
         Me.button25.Name = "button25"
         Me.checkEdit8.Name = "checkEdit8"
         Me.checkEdit9.Name = "checkEdit9"
         Me.checkEdit10.Name = "checkEdit10"
-        Me.lookUp14.Name = "lookUp14"
+        Me.RecordEditorLookUp.Name = "lookUp14"
         Me.button26.Name = "button26"
         Me.label45.Name = "label45"
-        Me.lookUp15.Name = "lookUp15"
+        Me.GetLookUpEdit2.Name = "lookUp15"
         Me.button27.Name = "button27"
         Me.label46.Name = "label46"
         Me.lookUp16.Name = "lookUp16"
@@ -886,7 +886,7 @@ Partial Public NotInheritable Class DataEntryForm5
         Me._button37.Name = "_button37"
         Me._label81.Name = "_label81"
         Me._button38.Name = "_button38"
-        Me._searchLookUp2.Name = "_searchLookUp2"
+        Me.FolderSearchLookUp.Name = "_searchLookUp2"
         Me._button39.Name = "_button39"
         Me._lookUp23.Name = "_lookUp23"
         Me._button40.Name = "_button40"
@@ -1045,15 +1045,15 @@ Partial Public NotInheritable Class DataEntryForm5
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetActionButton1, Me.GetCaptionLabel1, Me.GetCaptionLabel2, Me.GetMemoEdit1, Me.GetActionButton2, Me.GetLookUpField1, _
             Me.GetActionButton3, Me.GetCaptionLabel3, Me.GetLookUpField2, Me.GetActionButton4, Me.GetCaptionLabel4, Me.GetCaptionLabel5, _
-            Me.GetLookUpField3, Me.GetTextField1, Me.GetCaptionLabel6, Me.GetImageBox1, Me.GetActionButton5, Me.GetTextField2, _
+            Me.GetLookUpField3, Me.GetTextField1, Me.GetCaptionLabel6, Me.PreviewPicture, Me.GetActionButton5, Me.TitleTextEdit, _
             Me.GetCaptionLabel7, Me.GetLookUpField4, Me.GetActionButton6, Me.GetCaptionLabel8, Me.GetActionButton7, Me.GetCheckField1, _
             Me.GetCheckField2, Me.GetTextField3, Me.GetCaptionLabel9, Me.GetTextField4, Me.GetCaptionLabel10, Me.GetTextField5, _
             Me.GetCaptionLabel11, Me.GetTextField6, Me.label35, Me.group3, Me.label36, Me.label37, _
-            Me.checkEdit3, Me.textEdit22, Me.label38, Me.label39, Me.checkEdit4, Me.label40, _
-            Me.textEdit23, Me.checkEdit5, Me.lookUp13, Me.button23, Me.label41, Me.checkEdit6, _
+            Me.KeepMarginCheck, Me.GetTextEdit9, Me.label38, Me.label39, Me.GetCheckEdit1, Me.label40, _
+            Me.TextEdit52, Me.checkEdit5, Me.GetLookUpEdit1, Me.button23, Me.label41, Me.checkEdit6, _
             Me.textEdit24, Me.label42, Me.textEdit25, Me.label43, Me.button24, Me.checkEdit7, _
-            Me.label44, Me.searchLookUp1, Me.button25, Me.checkEdit8, Me.checkEdit9, Me.checkEdit10, _
-            Me.lookUp14, Me.button26, Me.label45, Me.lookUp15, Me.button27, Me.label46, _
+            Me.label44, Me.ExportSearchLookUp, Me.button25, Me.checkEdit8, Me.checkEdit9, Me.checkEdit10, _
+            Me.RecordEditorLookUp, Me.button26, Me.label45, Me.GetLookUpEdit2, Me.button27, Me.label46, _
             Me.lookUp16, Me.button28, Me.label47, Me.textEdit26, Me.label48, Me.label49, _
             Me.textEdit27, Me.lookUp17, Me.button29, Me.label50, Me.MainTextEdit, Me.FirstLabel, _
             Me.SecondTextEdit, Me.SecondLabel, Me.ThirdTextEdit, Me.ThirdLabel, Me.MainLookUp, Me.FourthLabel, _
@@ -1079,7 +1079,7 @@ Partial Public NotInheritable Class DataEntryForm5
             Me.LabelControl52, Me.txtVoucher, Me.LabelControl51, Me.GroupControl24, Me.txtTimNcc, Me.LabelControl55, _
             Me.txtTimKhach, Me.LabelControl53, Me.btnFindNcc22, Me.txtNoiDung11, Me.LabelControl62, Me.LabelControl63, _
             Me.PictureEdit14, Me.PictureEdit13, Me.LabelControl66, Me._textEdit49, Me._button35, Me.LookCOAKhac1, _
-            Me._button36, Me._label80, Me._button37, Me._label81, Me._button38, Me._searchLookUp2, _
+            Me._button36, Me._label80, Me._button37, Me._label81, Me._button38, Me.FolderSearchLookUp, _
             Me._button39, Me._lookUp23, Me._button40, Me._label82, Me._lookUp24, Me._button41, _
             Me.LabelControl70, Me._button42, Me.SourceLookUp, Me.TitleLabel, Me.NameBox, Me.NameLabel, _
             Me.CodeBox, Me.CodeLabel, Me.AmountBox, Me.AmountLabel, Me.DateBox, Me.DateLabel, _

@@ -5,19 +5,19 @@ Partial Class DataEntryForm5
     Friend WithEvents group3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents label36 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label37 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents checkEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents textEdit22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents KeepMarginCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetTextEdit9 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label38 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents checkEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents barSub5 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents barButton24 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents label40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit52 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents checkEdit5 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents barSub6 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents barButton25 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents lookUp13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents button23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents label41 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents checkEdit6 As DevExpress.XtraEditors.CheckEdit
@@ -28,7 +28,7 @@ Partial Class DataEntryForm5
     Friend WithEvents button24 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents checkEdit7 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents label44 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents ExportSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents gridView3 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents button25 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents barButton26 As DevExpress.XtraBars.BarButtonItem
@@ -39,10 +39,10 @@ Partial Class DataEntryForm5
     Friend WithEvents checkEdit9 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents checkEdit10 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents tabPage6 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents lookUp14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents RecordEditorLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents button26 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents label45 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUp15 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents button27 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents label46 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookUp16 As DevExpress.XtraEditors.LookUpEdit

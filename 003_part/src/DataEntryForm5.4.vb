@@ -159,8 +159,8 @@ Partial Public NotInheritable Class DataEntryForm5
             GetCaptionLabel2.Visible = False
             OptionalField1.Visible = False
             OptionalField2.Visible = False
-            GetLabel9.Visible = False
-            GetTextEdit7.Visible = False
+            label35.Visible = False
+            textEdit25.Visible = False
         Catch
         End Try
     End Sub

@@ -40,7 +40,7 @@ Partial NotInheritable Class DataEntryForm5
     Friend WithEvents _button37 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _label81 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button38 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _searchLookUp2 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents FolderSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView4 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _button39 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BarButtonItem27 As DevExpress.XtraBars.BarButtonItem

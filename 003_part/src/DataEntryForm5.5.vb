@@ -242,7 +242,7 @@ Partial Public NotInheritable Class DataEntryForm5
             GridHelper.FillControlValues(0, Me, Me.BoundControls, Me.FieldValues)
             Me.SavedNameText = Me.TitleBox.Text
             Me.SavedCodeText = Me.ReferenceBox.Text
-            Me.SavedNoteText = Me.GetTextEdit13.Text
+            Me.SavedNoteText = Me._textEdit6.Text
             Me.IsLoadingValues = False
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144246616)) & Me.MainTextEdit.Text & CallerVerifier.GetString2(-1144120496) & Me.SecondTextEdit.Text
             ' True skips the count queries here.

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class DataEntryForm5
             FourthLookUp.Tag = CallerVerifier.GetString2(-1144245169) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244744), String.Empty, False) & CallerVerifier.GetString2(-1144244787)
             ThirdLookUp.Tag = CallerVerifier.GetString2(-1144244810) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244901), String.Empty, False) & CallerVerifier.GetString2(-1144244907)
             FifthLookUp.Tag = CallerVerifier.GetString2(-1144244984) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244513), String.Empty, False) & CallerVerifier.GetString2(-1144244566)
-            SixthLookUp.Tag = CallerVerifier.GetString2(-1144244595) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244676), String.Empty, False) & CallerVerifier.GetString2(-1144244730)
+            lookUp18.Tag = CallerVerifier.GetString2(-1144244595) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244676), String.Empty, False) & CallerVerifier.GetString2(-1144244730)
             SecondLookUp.Tag = CallerVerifier.GetString2(-1144244239) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143998369), CallerVerifier.GetString2(-1144244396), True) & CallerVerifier.GetString2(-1144244421)
             RegionLookUp.Tag = CallerVerifier.GetString2(-1144244454) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144244089), String.Empty, False) & CallerVerifier.GetString2(-1144244113)
             OwnerLookUp.Tag = CallerVerifier.GetString2(-1144244136) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144243873), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1144243930)
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class DataEntryForm5
             GridHelper.BindLookUpFromFile(FourthLookUp, FourthLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242397), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(ThirdLookUp, ThirdLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232501), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(FifthLookUp, FifthLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232531), String.Empty, False, 12)
-            GridHelper.BindLookUpFromFile(SixthLookUp, SixthLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(lookUp18, lookUp18.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(SecondLookUp, SecondLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099950), CallerVerifier.GetString2(-1144242420), False, 12)
             GridHelper.BindLookUpFromFile(RegionLookUp, RegionLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144231946), String.Empty, False, 12)
             GridHelper.BindLookUpFromFile(OwnerLookUp, OwnerLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144232054), CallerVerifier.GetString2(-1144231946), False, 12)
@@ -55,50 +55,50 @@ Partial Public NotInheritable Class DataEntryForm5
             ' when element 2 of FormLauncher.CodeChars matches. Otherwise they keep whatever they
             ' held before.
             If CStr(FormLauncher.CodeChars(2)) = CallerVerifier.GetString2(-1144101506) Then
-                ExtraLookUp1.Tag = CallerVerifier.GetString2(-1144258478) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144258131), String.Empty, False) & CallerVerifier.GetString2(-1144258126)
-                GridHelper.BindLookUpFromFile(ExtraLookUp1, ExtraLookUp1.Tag, CallerVerifier.GetString2(-1144250294), CallerVerifier.GetString2(-1144250315), String.Empty, False, 12)
+                lookUp19.Tag = CallerVerifier.GetString2(-1144258478) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144258131), String.Empty, False) & CallerVerifier.GetString2(-1144258126)
+                GridHelper.BindLookUpFromFile(lookUp19, lookUp19.Tag, CallerVerifier.GetString2(-1144250294), CallerVerifier.GetString2(-1144250315), String.Empty, False, 12)
 
 
                 ' This integer is queried each time the form initializes and spliced into
                 ' ExtraLookUp2's Tag, so that lookup's content depends on the value read at that
                 ' moment.
                 Dim im As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144258189))
-                ExtraLookUp2.Tag = CallerVerifier.GetString2(-1144258262) & im.ToString & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257937), String.Empty, False) & CallerVerifier.GetString2(-1144257935)
-                GridHelper.BindLookUpFromFile(ExtraLookUp2, ExtraLookUp2.Tag, CallerVerifier.GetString2(-1144234168), CallerVerifier.GetString2(-1144250215), String.Empty, False, 12)
+                _lookUp20.Tag = CallerVerifier.GetString2(-1144258262) & im.ToString & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257937), String.Empty, False) & CallerVerifier.GetString2(-1144257935)
+                GridHelper.BindLookUpFromFile(_lookUp20, _lookUp20.Tag, CallerVerifier.GetString2(-1144234168), CallerVerifier.GetString2(-1144250215), String.Empty, False, 12)
 
-                ExtraLookUp3.Tag = CallerVerifier.GetString2(-1144258038) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257685), String.Empty, False) & CallerVerifier.GetString2(-1144257667)
-                GridHelper.BindLookUpFromFile(ExtraLookUp3, ExtraLookUp3.Tag, CallerVerifier.GetString2(-1144234065), CallerVerifier.GetString2(-1144234129), String.Empty, False, 12)
+                CbThangSrCt22.Tag = CallerVerifier.GetString2(-1144258038) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257685), String.Empty, False) & CallerVerifier.GetString2(-1144257667)
+                GridHelper.BindLookUpFromFile(CbThangSrCt22, CbThangSrCt22.Tag, CallerVerifier.GetString2(-1144234065), CallerVerifier.GetString2(-1144234129), String.Empty, False, 12)
 
-                ExtraLookUp4.Tag = CallerVerifier.GetString2(-1144257754) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257401), String.Empty, False) & CallerVerifier.GetString2(-1144257431)
-                GridHelper.BindLookUpFromFile(ExtraLookUp4, ExtraLookUp4.Tag, CallerVerifier.GetString2(-1144234482), CallerVerifier.GetString2(-1144234034), String.Empty, False, 12)
+                LookCOAKhac1.Tag = CallerVerifier.GetString2(-1144257754) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257401), String.Empty, False) & CallerVerifier.GetString2(-1144257431)
+                GridHelper.BindLookUpFromFile(LookCOAKhac1, LookCOAKhac1.Tag, CallerVerifier.GetString2(-1144234482), CallerVerifier.GetString2(-1144234034), String.Empty, False, 12)
 
                 GetLookUpEdit1.Tag = CallerVerifier.GetString2(-1144257454) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144257107), String.Empty, False) & CallerVerifier.GetString2(-1144257097)
                 GridHelper.BindLookUpFromFile(GetLookUpEdit1, GetLookUpEdit1.Tag, CallerVerifier.GetString2(-1144234385), CallerVerifier.GetString2(-1144234449), String.Empty, False, 12)
 
                 ' The four option lookups pass the same binding source argument and differ only in
                 ' their Tag.
-                OptionLookUp1.Tag = CallerVerifier.GetString2(-1144257158)
-                GridHelper.BindLookUpFromFile(OptionLookUp1, OptionLookUp1.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+                _lookUp23.Tag = CallerVerifier.GetString2(-1144257158)
+                GridHelper.BindLookUpFromFile(_lookUp23, _lookUp23.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-                OptionLookUp2.Tag = CallerVerifier.GetString2(-1144256921)
-                GridHelper.BindLookUpFromFile(OptionLookUp2, OptionLookUp2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+                _lookUp24.Tag = CallerVerifier.GetString2(-1144256921)
+                GridHelper.BindLookUpFromFile(_lookUp24, _lookUp24.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-                OptionLookUp3.Tag = CallerVerifier.GetString2(-1144256658)
-                GridHelper.BindLookUpFromFile(OptionLookUp3, OptionLookUp3.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+                SourceLookUp.Tag = CallerVerifier.GetString2(-1144256658)
+                GridHelper.BindLookUpFromFile(SourceLookUp, SourceLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-                OptionLookUp4.Tag = CallerVerifier.GetString2(-1144256375)
-                GridHelper.BindLookUpFromFile(OptionLookUp4, OptionLookUp4.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+                _lookUp1.Tag = CallerVerifier.GetString2(-1144256375)
+                GridHelper.BindLookUpFromFile(_lookUp1, _lookUp1.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
             End If
 
-            SeventhLookUp.Tag = CallerVerifier.GetString2(-1144256083) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144256192), String.Empty, False) & CallerVerifier.GetString2(-1144256213)
-            GridHelper.BindLookUpFromFile(SeventhLookUp, SeventhLookUp.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256242), String.Empty, False, 12)
+            _lookUp2.Tag = CallerVerifier.GetString2(-1144256083) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144256192), String.Empty, False) & CallerVerifier.GetString2(-1144256213)
+            GridHelper.BindLookUpFromFile(_lookUp2, _lookUp2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256242), String.Empty, False, 12)
 
             GetLookUpEdit2.Tag = CallerVerifier.GetString2(-1144256227)
             GridHelper.BindLookUpFromFile(GetLookUpEdit2, GetLookUpEdit2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            ChoiceEdit5.Tag = CallerVerifier.GetString2(-1144255518) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255665), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
-            GridHelper.BindLookUpFromFile(ChoiceEdit5, ChoiceEdit5.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
+            textEdit26.Tag = CallerVerifier.GetString2(-1144255518) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255665), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
+            GridHelper.BindLookUpFromFile(textEdit26, textEdit26.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144255698), False, 12)
 
             ChoiceEdit2.Tag = CallerVerifier.GetString2(-1144255695) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144255356), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144244730)
             GridHelper.BindLookUpFromFile(ChoiceEdit2, ChoiceEdit2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), CallerVerifier.GetString2(-1144246835), False, 12)
@@ -117,12 +117,12 @@ Partial Public NotInheritable Class DataEntryForm5
             ' Set after the binding call, on the view the call was given.
             ExportSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
 
-            DetailLookUp1.Tag = CallerVerifier.GetString2(-1144254297) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254376), String.Empty, False) & CallerVerifier.GetString2(-1144254421)
-            GridHelper.BindLookUpFromFile(DetailLookUp1, DetailLookUp1.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144254436), String.Empty, False, 12)
+            lookUp16.Tag = CallerVerifier.GetString2(-1144254297) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254376), String.Empty, False) & CallerVerifier.GetString2(-1144254421)
+            GridHelper.BindLookUpFromFile(lookUp16, lookUp16.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144254436), String.Empty, False, 12)
 
             ' Same Tag and same source as DetailLookUp1, so both lookups list the same rows.
-            DetailLookUp2.Tag = CallerVerifier.GetString2(-1144254297) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254376), String.Empty, False) & CallerVerifier.GetString2(-1144254421)
-            GridHelper.BindLookUpFromFile(DetailLookUp2, DetailLookUp2.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144254436), String.Empty, False, 12)
+            lookUp17.Tag = CallerVerifier.GetString2(-1144254297) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144254376), String.Empty, False) & CallerVerifier.GetString2(-1144254421)
+            GridHelper.BindLookUpFromFile(lookUp17, lookUp17.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144254436), String.Empty, False, 12)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144253967) & ex.Message.ToString, 10000)
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class DataEntryForm5
             ' The name is captured here, before the delete, because the WooCommerce branch needs
             ' it once the record is gone.
             Dim semsg As New List(Of String)
-            semsg.Add(NameEdit.Text)
+            semsg.Add(FifthTextEdit.Text)
 
             Dim sret As Boolean
             ' Only a True result leads to syncing and closing. On False the form stays open and
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class DataEntryForm5
                             If Not SyncCheckEdit.Checked Then
                                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144252708), 10000)
                             Else
-                                WooCommerceSync.UpdateVisibilityAsync(_currentId, NameEdit.Text, True, True)
+                                WooCommerceSync.UpdateVisibilityAsync(_currentId, FifthTextEdit.Text, True, True)
                             End If
 
                         End If

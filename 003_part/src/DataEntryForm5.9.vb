@@ -62,11 +62,11 @@ Partial Public NotInheritable Class DataEntryForm5
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144201125)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Return False
                         End If
-                        If GridHelper.ValidateLookUpEdit(Me.SixthLookUp, String.Empty, False, False) = False Then
+                        If GridHelper.ValidateLookUpEdit(Me.lookUp18, String.Empty, False, False) = False Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144200712)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Return False
                         End If
-                        If GridHelper.ValidateLookUpEdit(Me.SeventhLookUp, String.Empty, False, False) = False Then
+                        If GridHelper.ValidateLookUpEdit(Me._lookUp2, String.Empty, False, False) = False Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144200803)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Return False
                         End If
@@ -109,9 +109,9 @@ Partial Public NotInheritable Class DataEntryForm5
                         Return False
                     End If
                 End If
-                If Me.GetTextEdit13.Text.Length > 0 Then
-                    Dim noteCount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144200136) + Me.GetTextEdit13.Text.Replace("'", "''") + CallerVerifier.GetString2(-1144101318))
-                    If Me.SavedNoteText <> Me.GetTextEdit13.Text And Me.SavedNoteText <> String.Empty Then noteCount += 1
+                If Me._textEdit6.Text.Length > 0 Then
+                    Dim noteCount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144200136) + Me._textEdit6.Text.Replace("'", "''") + CallerVerifier.GetString2(-1144101318))
+                    If Me.SavedNoteText <> Me._textEdit6.Text And Me.SavedNoteText <> String.Empty Then noteCount += 1
                     If noteCount - IIf(Me._isNewRecord, 0, 1) - IIf(Me._dataLoaded, 1, 0) > 0 Then
                         ' A duplicate note only warns. The save continues only on Yes; No and
                         ' Cancel both fail validation.
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class DataEntryForm5
             If RemoteSync.IsDisabled = False Then
                 If Me.OptionCheck2.Checked = True Then
                     If Convert.ToDecimal(Me.CodeBox.Text) > 0 Then
-                        Me.GetTextEdit7.Text = Convert.ToDecimal((Me.CodeBox.Text) + ((Me.CodeBox.Text) * ((Me.TextInput3.Text) / 100))).ToString(CallerVerifier.GetString2(-1144199916) + String.Empty.PadLeft(4, CChar("0")))
+                        Me.textEdit25.Text = Convert.ToDecimal((Me.CodeBox.Text) + ((Me.CodeBox.Text) * ((Me.TextInput3.Text) / 100))).ToString(CallerVerifier.GetString2(-1144199916) + String.Empty.PadLeft(4, CChar("0")))
                     End If
                 End If
                 If Me.OptionCheck3.Checked = True Then

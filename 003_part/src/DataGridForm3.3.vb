@@ -20,9 +20,9 @@ Partial Public NotInheritable Class DataGridForm3
             ' Column styling below comes after binding and layout loading. A column lookup by a
             ' name the bound result lacks returns Nothing, and the exception that follows ends the
             ' rest of the styling.
-            DataAccess2.BindGridFromCode(GridControl1, _captionText)
-            GridHelper.ApplyColumnWidths(GridControl1, GridView1, Me, _layoutFileName, False, False)
-            GridHelper.FixColumns(GridControl1, GridView1, _defaultLayoutName)
+            DataAccess2.BindGridFromCode(GridControl, _captionText)
+            GridHelper.ApplyColumnWidths(GridControl, GridView1, Me, _layoutFileName, False, False)
+            GridHelper.FixColumns(GridControl, GridView1, _defaultLayoutName)
 
             GridView1.Columns(CallerVerifier.GetString2(-1142669132)).ColumnEdit = _checkEditRepository
             GridView1.Columns(CallerVerifier.GetString2(-1142669201)).ColumnEdit = _checkEditRepository
@@ -125,10 +125,10 @@ Partial Public NotInheritable Class DataGridForm3
         Try
             ' TryCast gives Nothing when the main view is not a GridView, and export is then
             ' skipped.
-            Dim layoutView = TryCast(GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            Dim layoutView = TryCast(GridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
             If layoutView Is Nothing Then Return
             ' Any export failure is swallowed without a message.
-            Call GridHelper.ExportGridView(GridControl1, layoutView, CStr(ExportFormatItem.EditValue), False, True)
+            Call GridHelper.ExportGridView(GridControl, layoutView, CStr(ExportFormatItem.EditValue), False, True)
         Catch
         End Try
     End Sub
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class DataGridForm3
             ' The first column's value is taken as the record id. With no focused row or a null
             ' value the exception is swallowed and nothing opens.
             Dim drv As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
-            Call FormLauncher.OpenGridChildForm(AppHost.AppHost.AppHost(), CInt(drv.Item(0)), GridControl1, String.Empty, Nothing, False, Nothing, GridView1)
+            Call FormLauncher.OpenGridChildForm(AppHost.AppHost.AppHost(), CInt(drv.Item(0)), GridControl, String.Empty, Nothing, False, Nothing, GridView1)
 
         Catch
         End Try

@@ -377,7 +377,7 @@ Partial Public NotInheritable Class DataImportForm
                     If found = True Then
                         processedIds.Add(matchRow.Item(idColumn))
                         If TestCheck.Checked = True Then remainingIds.Remove(matchRow.Item(idColumn))
-                        If UpdateCheck.Checked = True Then
+                        If RememberCheck.Checked = True Then
                             resultText = BuildUpdateSql(index, sourceRow, matchRow, importedTable, targetTable)
                             ' A specific return string from BuildUpdateSql signals failure and
                             ' aborts this table. An empty string means there is nothing to change,

@@ -413,7 +413,7 @@ Partial Public NotInheritable Class DataImportForm
             ' Finally re-enables this item even when the comparison throws.
             ConnectBarItem.Enabled = False
 
-            IncludeAll = IncludeAllCheck.Checked
+            IncludeAll = AutoLoadCheck.Checked
             ResultGridView = FileGridView
 
             ' The Boolean result is ignored, and errors are already reported inside the call.
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class DataImportForm
             ' it on every exit.
             ClearPasswordBarItem.Enabled = False
 
-            IncludeAll = IncludeAllCheck.Checked
+            IncludeAll = AutoLoadCheck.Checked
             ResultGridView = FileGridView
 
             RunComparison()

@@ -156,7 +156,7 @@ Partial Public NotInheritable Class DataImportForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            StartButton.Enabled = True
+            CancelButton2.Enabled = True
             WaitPanel.Visible = False
             WaitMessage.Visible = False
         End Try

@@ -33,16 +33,16 @@ Partial Public NotInheritable Class DateRangeFilterForm3
             Dim ImpID As Integer = 0
             If CheckEdit1.Checked = True Then
                 If ItemTable IsNot Nothing And SummaryTable IsNot Nothing And ItemDetailTable IsNot Nothing And HeaderTable IsNot Nothing Then
-                    ProgressPanel1.Properties.Step = 1
-                    ProgressPanel1.Properties.PercentView = True
-                    ProgressPanel1.Properties.Maximum = ItemDetailTable.Rows.Count
-                    ProgressPanel1.Properties.Minimum = 0
-                    ProgressPanel1.EditValue = 0
+                    ExportProgress.Properties.Step = 1
+                    ExportProgress.Properties.PercentView = True
+                    ExportProgress.Properties.Maximum = ItemDetailTable.Rows.Count
+                    ExportProgress.Properties.Minimum = 0
+                    ExportProgress.EditValue = 0
 
                     For Each ItemRw As DataRow In ItemDetailTable.Rows
-                        ProgressPanel1.PerformStep()
-                        ProgressPanel1.Update()
-                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attribut id (SKU): {0} dari {1}"), ProgressPanel1.EditValue, ProgressPanel1.Properties.Maximum)
+                        ExportProgress.PerformStep()
+                        ExportProgress.Update()
+                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attribut id (SKU): {0} dari {1}"), ExportProgress.EditValue, ExportProgress.Properties.Maximum)
 
                         If AppHelper.IsNullOrEmptyValue(ItemRw(Fields.sIDMarket)) Then
                             TempMsgString += TranslationModule.Translate("Silahkan Lengkapi IDMarket untuk sku: ") & ItemRw(Fields.sSku)
@@ -133,22 +133,22 @@ Partial Public NotInheritable Class DateRangeFilterForm3
             ' This pass is reached only if the product pass did not return False. Either pass runs
             ' only when its check box is ticked.
             If CheckEdit2.Checked = True Then
-                ProgressPanel1.Properties.Step = 1
-                ProgressPanel1.Properties.PercentView = True
+                ExportProgress.Properties.Step = 1
+                ExportProgress.Properties.PercentView = True
                 ' The progress panel is reset here because the product pass may have left it at
                 ' its own maximum.
                 If VariantItemTable IsNot Nothing And VariantSummaryTable IsNot Nothing And VariantItemDetailTable IsNot Nothing And VariantHeaderTable IsNot Nothing Then
-                    ProgressPanel1.Properties.Maximum = VariantItemDetailTable.Rows.Count
-                    ProgressPanel1.Properties.Minimum = 0
-                    ProgressPanel1.EditValue = 0
+                    ExportProgress.Properties.Maximum = VariantItemDetailTable.Rows.Count
+                    ExportProgress.Properties.Minimum = 0
+                    ExportProgress.EditValue = 0
 
                     ' Rows here follow the same order as the product pass: validate, then match,
                     ' then update the summary, then update the source row.
                     For Each ItemRw As DataRow In VariantItemDetailTable.Rows
-                        ProgressPanel1.PerformStep()
-                        ProgressPanel1.Update() ' Force a refresh 
+                        ExportProgress.PerformStep()
+                        ExportProgress.Update() ' Force a refresh 
                         Application.DoEvents() ' Enable events 
-                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attibut id (idVarian) : {0} dari {1}"), ProgressPanel1.EditValue, ProgressPanel1.Properties.Maximum)
+                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attibut id (idVarian) : {0} dari {1}"), ExportProgress.EditValue, ExportProgress.Properties.Maximum)
                         If AppHelper.IsNullOrEmptyValue(ItemRw(Fields.sIDMarket)) Then
                             TempMsgString += "Silahkan Lengkapi IDMarket untuk sku: " & ItemRw(Fields.sSku)
                             Return False

@@ -2,29 +2,29 @@ Partial Class DateRangeFilterForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents _criteriaGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _criteriaLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ProgressLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _criteriaCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents _captionLabel1 As Windows.Forms.Label
     Friend WithEvents _captionLabel2 As Windows.Forms.Label
-    Friend WithEvents PxTDateFrom As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _toDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TglAwal As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TglAkhir As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _dateGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtDrName As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _searchLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _resultLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents AttachmentPath3TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SelectionCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CharacterCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ExportProgress As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _refreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CbPaidStat As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents PatientInfo As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents MessageMemoEdit As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents SimpleButton11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtPhone As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AttachmentPath4TextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _notesLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CbSearchCriteria As DevExpress.XtraEditors.CheckedComboBoxEdit
@@ -37,25 +37,25 @@ Partial Class DateRangeFilterForm3
     Friend WithEvents CbGender As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SimpleButton9 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtItmName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents JournalPathEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TxtSearchTxt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AccountPathEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CheckEdit2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _amountText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents JournalPath2Edit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _amountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _totalText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AccountPath2Edit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _totalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _balanceLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _activeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ReverseSignCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _activeGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _closedCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OpenFilesCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _closedGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _closedLabel As Windows.Forms.Label
     Friend WithEvents _applyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FirstOptionCheckEdit As DevExpress.XtraEditors.CheckEdit
 End Class

@@ -21,9 +21,9 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     'Richiesto da Progettazione Windows Form
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents DateEdit_Date_Start As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents SimpleButton_Where_Search_Advanced_Filter As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit_Where_Search_For As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AttachmentPath1TextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButton_Where_Search_Clear As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl_Where_Search_Num_Docs As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckedComboBoxEdit_Where_Research_In As DevExpress.XtraEditors.CheckedComboBoxEdit
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     Friend WithEvents XtraTabPage_Related_Documents_Text As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents MemoEdit_Related_Documents_Show As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents SimpleButton_Related_Docs_Start_Search As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit_Related_Docs_Search_For As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AttachmentPath2TextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl_Related_Doc_Search_For As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckedComboBoxEdit_Related_Doc_Search_Option As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents LabelControl_Related_Doc_Search_When_Type As DevExpress.XtraEditors.LabelControl
@@ -44,16 +44,16 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     Friend WithEvents CheckedComboBoxEdit_Related_Doc_Search_Area As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents GroupControl_2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SimpleButton_Employee_Docs_Start As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit_Employee_Docs_Search_For As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl_Employee_Docs_For As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton_Employee_Docs_Clear As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit_Employee_Docs_Filter As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit12 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl_Employee_Docs_Filter As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents RadioButton_Employee_Docs_All As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents RadioButton_Option_Search_Docs_Of As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents TextEdit_Employee_Docs_Residuals As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondOptionCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents MergeFilesCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SelectionCheckedComboBoxEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl_Employee_Docs_Res_This As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CheckEdit_Employee_Docs_Option As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SecondFormatCheck As DevExpress.XtraEditors.CheckEdit
 
     ''' <summary>
     ''' Both counters start at 0 until code assigns them.

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class DateRangeForm6
 
 
 
-            _codeEdit.Text = _captionText
+            CodeText.Text = _captionText
             Dim filterList As String = String.Empty
             ' The saved list is used only when the first setting is true and the second is
             ' non-empty. Semicolons become commas for the query text, so "3;7;9" becomes "3,7,9".
@@ -85,8 +85,8 @@ Partial Public NotInheritable Class DateRangeForm6
             Dim startText As String = Format(_startDateEdit.DateTime.Date, CallerVerifier.GetString2(-1143703931))
             ' The end date comes before the start date in this text. Both texts share the prefix,
             ' _lastFilter and separators and differ only in the final suffix.
-            _searchEdit.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674124)
-            _nameEdit.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674145)
+            CodeFilterText.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674124)
+            NameText.Text = CallerVerifier.GetString2(-1143703916) & _lastFilter & CallerVerifier.GetString2(-1144076964) & endText & CallerVerifier.GetString2(-1144076964) & startText & CallerVerifier.GetString2(-1143674145)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143578423) & ex.Message.ToString, 10000)
         End Try

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class DateRangeForm6
 
             GroupOneRemarkTable = Nothing
 
-            If GetShowAllCheck().Checked Then
+            If ShowAllCheck().Checked Then
 
                 If GetItemList().EditValue.ToString.Length > 0 Then
 

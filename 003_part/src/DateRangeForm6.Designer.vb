@@ -38,7 +38,7 @@ Partial Class DateRangeForm6
         Me.ProductList = New DevExpress.XtraEditors.CheckedComboBoxEdit()
         Me.MainLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CategoryList = New DevExpress.XtraEditors.CheckedComboBoxEdit()
-        Me.NoteLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetNoteLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ExportCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.ActionGroup = New DevExpress.XtraEditors.GroupControl()
@@ -53,8 +53,8 @@ Partial Class DateRangeForm6
         Me.CodeText = New DevExpress.XtraEditors.TextEdit()
         Me.StatusLabel = New System.Windows.Forms.Label()
         Me.VersionLabel = New System.Windows.Forms.Label()
-        Me.StartDate = New DevExpress.XtraEditors.DateEdit()
-        Me.EndDate = New DevExpress.XtraEditors.DateEdit()
+        Me.GetStartDate = New DevExpress.XtraEditors.DateEdit()
+        Me.GetEndDate = New DevExpress.XtraEditors.DateEdit()
         Me.FilterGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ResetButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ReportText = New DevExpress.XtraEditors.TextEdit()
@@ -70,7 +70,7 @@ Partial Class DateRangeForm6
         Me.DetailTabs = New DevExpress.XtraTab.XtraTabControl()
         Me.DetailPage = New DevExpress.XtraTab.XtraTabPage()
         Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
-        Me.ActiveCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetExportCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.AmountLabel = New DevExpress.XtraEditors.LabelControl()
         Me.HintLabel = New DevExpress.XtraEditors.LabelControl()
         Me.BrowseButton = New DevExpress.XtraEditors.SimpleButton()
@@ -90,10 +90,10 @@ Partial Class DateRangeForm6
         CType(Me.NameText.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusList.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CodeText.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StartDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StartDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EndDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EndDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetStartDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetStartDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEndDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEndDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FilterGroup.SuspendLayout()
         CType(Me.ReportText.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -105,7 +105,7 @@ Partial Class DateRangeForm6
         Me.DetailTabs.SuspendLayout()
         Me.DetailPage.SuspendLayout()
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ActiveCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetExportCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MainGroup
@@ -118,8 +118,8 @@ Partial Class DateRangeForm6
         Me.MainGroup.Controls.Add(Me.CodeText)
         Me.MainGroup.Controls.Add(Me.StatusLabel)
         Me.MainGroup.Controls.Add(Me.VersionLabel)
-        Me.MainGroup.Controls.Add(Me.StartDate)
-        Me.MainGroup.Controls.Add(Me.EndDate)
+        Me.MainGroup.Controls.Add(Me.GetStartDate)
+        Me.MainGroup.Controls.Add(Me.GetEndDate)
         Me.MainGroup.Location = New System.Drawing.Point(2, 72)
         Me.MainGroup.Name = "GroupControl3"
         Me.MainGroup.Size = New System.Drawing.Size(786, 206)
@@ -148,7 +148,7 @@ Partial Class DateRangeForm6
         Me.OptionsGroup.Controls.Add(Me.ProductList)
         Me.OptionsGroup.Controls.Add(Me.MainLabel)
         Me.OptionsGroup.Controls.Add(Me.CategoryList)
-        Me.OptionsGroup.Controls.Add(Me.NoteLabel)
+        Me.OptionsGroup.Controls.Add(Me.GetNoteLabel)
         Me.OptionsGroup.Controls.Add(Me.CloseButton)
         Me.OptionsGroup.Location = New System.Drawing.Point(6, 79)
         Me.OptionsGroup.Name = "GroupControl4"
@@ -214,12 +214,12 @@ Partial Class DateRangeForm6
         '
         'NoteLabel
         '
-        Me.NoteLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.NoteLabel.Location = New System.Drawing.Point(15, 69)
-        Me.NoteLabel.Name = "GroupControl1"
-        Me.NoteLabel.Size = New System.Drawing.Size(39, 13)
-        Me.NoteLabel.TabIndex = 101
-        Me.NoteLabel.Text = "Klantstatus:"
+        Me.GetNoteLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetNoteLabel.Location = New System.Drawing.Point(15, 69)
+        Me.GetNoteLabel.Name = "GroupControl1"
+        Me.GetNoteLabel.Size = New System.Drawing.Size(39, 13)
+        Me.GetNoteLabel.TabIndex = 101
+        Me.GetNoteLabel.Text = "Klantstatus:"
         '
         'CloseButton
         '
@@ -379,41 +379,41 @@ Partial Class DateRangeForm6
         '
         'StartDate
         '
-        Me.StartDate.EditValue = Nothing
-        Me.StartDate.Location = New System.Drawing.Point(320, 50)
-        Me.StartDate.Name = "cmbDdatumVan"
-        CType(Me.StartDate.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.StartDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.StartDate.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.StartDate.Properties.DisplayFormat.FormatString = "yyyy-MM-dd"
-        Me.StartDate.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.StartDate.Properties.EditFormat.FormatString = "yyyy-MM-dd"
-        Me.StartDate.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.StartDate.Properties.Mask.EditMask = "yyyy-MM-dd"
-        Me.StartDate.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.StartDate.Properties.ShowWeekNumbers = True
-        Me.StartDate.Size = New System.Drawing.Size(85, 20)
-        Me.StartDate.TabIndex = 96
-        Me.StartDate.TabStop = False
+        Me.GetStartDate.EditValue = Nothing
+        Me.GetStartDate.Location = New System.Drawing.Point(320, 50)
+        Me.GetStartDate.Name = "cmbDdatumVan"
+        CType(Me.GetStartDate.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetStartDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetStartDate.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetStartDate.Properties.DisplayFormat.FormatString = "yyyy-MM-dd"
+        Me.GetStartDate.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetStartDate.Properties.EditFormat.FormatString = "yyyy-MM-dd"
+        Me.GetStartDate.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetStartDate.Properties.Mask.EditMask = "yyyy-MM-dd"
+        Me.GetStartDate.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetStartDate.Properties.ShowWeekNumbers = True
+        Me.GetStartDate.Size = New System.Drawing.Size(85, 20)
+        Me.GetStartDate.TabIndex = 96
+        Me.GetStartDate.TabStop = False
         '
         'EndDate
         '
-        Me.EndDate.EditValue = Nothing
-        Me.EndDate.Location = New System.Drawing.Point(320, 24)
-        Me.EndDate.Name = "Datum"
-        CType(Me.EndDate.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.EndDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.EndDate.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.EndDate.Properties.DisplayFormat.FormatString = "yyyy-MM-dd"
-        Me.EndDate.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.EndDate.Properties.EditFormat.FormatString = "yyyy-MM-dd"
-        Me.EndDate.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.EndDate.Properties.Mask.EditMask = "yyyy-MM-dd"
-        Me.EndDate.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.EndDate.Properties.ShowWeekNumbers = True
-        Me.EndDate.Size = New System.Drawing.Size(85, 20)
-        Me.EndDate.TabIndex = 95
-        Me.EndDate.TabStop = False
+        Me.GetEndDate.EditValue = Nothing
+        Me.GetEndDate.Location = New System.Drawing.Point(320, 24)
+        Me.GetEndDate.Name = "Datum"
+        CType(Me.GetEndDate.Properties, DevExpress.XtraEditors.Repository.RepositoryItemTextEdit).AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetEndDate.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetEndDate.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetEndDate.Properties.DisplayFormat.FormatString = "yyyy-MM-dd"
+        Me.GetEndDate.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetEndDate.Properties.EditFormat.FormatString = "yyyy-MM-dd"
+        Me.GetEndDate.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetEndDate.Properties.Mask.EditMask = "yyyy-MM-dd"
+        Me.GetEndDate.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetEndDate.Properties.ShowWeekNumbers = True
+        Me.GetEndDate.Size = New System.Drawing.Size(85, 20)
+        Me.GetEndDate.TabIndex = 95
+        Me.GetEndDate.TabStop = False
         '
         'FilterGroup
         '
@@ -559,18 +559,18 @@ Partial Class DateRangeForm6
         '
         'ActiveCheck
         '
-        Me.ActiveCheck.EditValue = True
-        Me.ActiveCheck.Location = New System.Drawing.Point(321, 407)
-        Me.ActiveCheck.Name = "chkCommentaar"
-        Me.ActiveCheck.Properties.Caption = "Leveren Commentaar Hier in."
-        Me.ActiveCheck.Size = New System.Drawing.Size(118, 20)
+        Me.GetExportCheck.EditValue = True
+        Me.GetExportCheck.Location = New System.Drawing.Point(321, 407)
+        Me.GetExportCheck.Name = "chkCommentaar"
+        Me.GetExportCheck.Properties.Caption = "Leveren Commentaar Hier in."
+        Me.GetExportCheck.Size = New System.Drawing.Size(118, 20)
         ToolTipTitleItem6.Text = "Let op:"
         ToolTipItem6.LeftIndent = 6
         ToolTipItem6.Text = "Indien aangevinkt, werkblad met commentaar hier in leveren."
         SuperToolTip6.Items.Add(ToolTipTitleItem6)
         SuperToolTip6.Items.Add(ToolTipItem6)
-        Me.ActiveCheck.SuperTip = SuperToolTip6
-        Me.ActiveCheck.TabIndex = 535
+        Me.GetExportCheck.SuperTip = SuperToolTip6
+        Me.GetExportCheck.TabIndex = 535
         '
         'AmountLabel
         '
@@ -640,7 +640,7 @@ Partial Class DateRangeForm6
         Me.Controls.Add(Me.BrowseButton)
         Me.Controls.Add(Me.HintLabel)
         Me.Controls.Add(Me.AmountLabel)
-        Me.Controls.Add(Me.ActiveCheck)
+        Me.Controls.Add(Me.GetExportCheck)
         Me.Controls.Add(Me.ResultLabel)
         Me.Controls.Add(Me.CategoryGroup)
         Me.Controls.Add(Me.LoadProgress)
@@ -669,10 +669,10 @@ Partial Class DateRangeForm6
         CType(Me.NameText.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusList.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CodeText.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StartDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StartDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EndDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EndDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetStartDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetStartDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEndDate.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEndDate.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FilterGroup.ResumeLayout(False)
         Me.FilterGroup.PerformLayout()
@@ -685,7 +685,7 @@ Partial Class DateRangeForm6
         Me.DetailTabs.ResumeLayout(False)
         Me.DetailPage.ResumeLayout(False)
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ActiveCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetExportCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -699,7 +699,7 @@ Partial Class DateRangeForm6
     Friend WithEvents ProductList As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents MainLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CategoryList As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetNoteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ExportCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ActionGroup As DevExpress.XtraEditors.GroupControl
@@ -714,8 +714,8 @@ Partial Class DateRangeForm6
     Friend WithEvents CodeText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents VersionLabel As System.Windows.Forms.Label
-    Friend WithEvents StartDate As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents EndDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetStartDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetEndDate As DevExpress.XtraEditors.DateEdit
     Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ReportText As DevExpress.XtraEditors.TextEdit
@@ -731,7 +731,7 @@ Partial Class DateRangeForm6
     Friend WithEvents DetailTabs As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents DetailPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents ActiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetExportCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents AmountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents HintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton

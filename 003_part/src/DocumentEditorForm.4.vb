@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DocumentEditorForm
                         ' matter.
                         cmd.Parameters.Add("@FileSourceHTML", SqlDbType.VarChar, -1)
                         cmd.Parameters("@ID").Value = _keyHandle
-                        cmd.Parameters("@FileSourceHTML").Value = GetMemoEdit().Text
+                        cmd.Parameters("@FileSourceHTML").Value = notesMemo().Text
                         affectedRow = cmd.ExecuteNonQuery
 
                         ' The change is committed only when exactly one row matched. Otherwise the
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class DocumentEditorForm
                         ' before the filter.
                         cmdOLE.Parameters.Add("@FileSourceHTML", OleDb.OleDbType.LongVarWChar)
                         cmdOLE.Parameters.Add("@ID", OleDb.OleDbType.Integer)
-                        cmdOLE.Parameters("@FileSourceHTML").Value = GetMemoEdit().Text
+                        cmdOLE.Parameters("@FileSourceHTML").Value = notesMemo().Text
                         cmdOLE.Parameters("@ID").Value = _keyHandle
                         affectedRow = cmdOLE.ExecuteNonQuery
                         If affectedRow = 1 Then
@@ -93,10 +93,10 @@ Partial Public NotInheritable Class DocumentEditorForm
                 End If
             Else
                 If Not _memoEdit Is Nothing Then
-                    _memoEdit.Text = GetMemoEdit().Text
+                    _memoEdit.Text = notesMemo().Text
                 End If
                 If Not _gridView Is Nothing Then
-                    _gridView.SetRowCellValue(_rowHandle, _gridView.Columns(_columnName), GetMemoEdit().Text)
+                    _gridView.SetRowCellValue(_rowHandle, _gridView.Columns(_columnName), notesMemo().Text)
                 End If
             End If
             ' This runs after a failed save too, because the inner Catch handles it. Only an
@@ -113,8 +113,8 @@ Partial Public NotInheritable Class DocumentEditorForm
     ''' </summary>
     Public Sub SetContent(html As String)
         Try
-            GetMemoEdit().Text = html
-            GetPreviewBrowser().DocumentText = GetMemoEdit().Text
+            notesMemo().Text = html
+            GetPreviewBrowser().DocumentText = notesMemo().Text
             GetRichEditControl().Document.HtmlText = html
         Catch
 
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class DocumentEditorForm
         Try
             ' Both views are rebuilt from the editor's whole range, so the memo always shows the
             ' editor's HTML and not text typed into the memo.
-            GetMemoEdit().Text = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
+            notesMemo().Text = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
             GetPreviewBrowser().DocumentText = GetRichEditControl().Document.GetHtmlText(GetRichEditControl().Document.Range, Nothing)
         Catch
 

@@ -1,7 +1,7 @@
 Partial NotInheritable Class EditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents searchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents SearchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents gridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents groupControl6 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents spinEdit4 As DevExpress.XtraEditors.SpinEdit
@@ -22,14 +22,14 @@ Partial NotInheritable Class EditorForm2
     Friend WithEvents labelControl30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents textEdit17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CcLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl32 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ModeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents textEdit18 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl33 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents textEdit19 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FilterLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl35 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents textEdit20 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl36 As DevExpress.XtraEditors.LabelControl

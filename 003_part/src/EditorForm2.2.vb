@@ -28,7 +28,7 @@ Partial Public NotInheritable Class EditorForm2
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.searchLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.SearchLookUp1 = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.gridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.groupControl6 = New DevExpress.XtraEditors.GroupControl()
         Me.spinEdit4 = New DevExpress.XtraEditors.SpinEdit()
@@ -49,14 +49,14 @@ Partial Public NotInheritable Class EditorForm2
         Me.labelControl30 = New DevExpress.XtraEditors.LabelControl()
         Me.textEdit17 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl31 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit8 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CcLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl32 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit9 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ModeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.textEdit18 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl33 = New DevExpress.XtraEditors.LabelControl()
         Me.textEdit19 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl34 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit10 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.FilterLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl35 = New DevExpress.XtraEditors.LabelControl()
         Me.textEdit20 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl36 = New DevExpress.XtraEditors.LabelControl()
@@ -250,7 +250,7 @@ Partial Public NotInheritable Class EditorForm2
         Me.dockControl4.Dock = System.Windows.Forms.DockStyle.Top
         Me.dockControl4.Manager = Me.barManager
         Me.tabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tabPage8, Me.tabPage1, Me.tabPage2, Me.tabPage3, Me.tabPage4, Me.tabPage5, Me.tabPage6, Me.tabPage7})
-        Me.searchLookUpEdit.Name = "searchLookUpEdit"
+        Me.SearchLookUp1.Name = "searchLookUpEdit"
         Me.groupControl6.Name = "groupControl6"
         Me.spinEdit4.Name = "spinEdit4"
         Me.label4.Name = "label4"
@@ -270,14 +270,14 @@ Partial Public NotInheritable Class EditorForm2
         Me.labelControl30.Name = "labelControl30"
         Me.textEdit17.Name = "textEdit17"
         Me.labelControl31.Name = "labelControl31"
-        Me.lookUpEdit8.Name = "lookUpEdit8"
+        Me.CcLookUp.Name = "lookUpEdit8"
         Me.labelControl32.Name = "labelControl32"
-        Me.lookUpEdit9.Name = "lookUpEdit9"
+        Me.ModeLookUp.Name = "lookUpEdit9"
         Me.textEdit18.Name = "textEdit18"
         Me.labelControl33.Name = "labelControl33"
         Me.textEdit19.Name = "textEdit19"
         Me.labelControl34.Name = "labelControl34"
-        Me.lookUpEdit10.Name = "lookUpEdit10"
+        Me.FilterLookUp.Name = "lookUpEdit10"
         Me.labelControl35.Name = "labelControl35"
         Me.textEdit20.Name = "textEdit20"
         Me.labelControl36.Name = "labelControl36"
@@ -435,11 +435,11 @@ Partial Public NotInheritable Class EditorForm2
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.searchLookUpEdit, Me.groupControl6, Me.spinEdit4, Me.label4, Me.checkEdit8, Me.groupControl7, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.SearchLookUp1, Me.groupControl6, Me.spinEdit4, Me.label4, Me.checkEdit8, Me.groupControl7, _
             Me.textEdit15, Me.labelControl23, Me.labelControl24, Me.labelControl25, Me.groupControl8, Me.labelControl26, _
             Me.labelControl27, Me.textEdit16, Me.labelControl28, Me.groupControl9, Me.labelControl29, Me.labelControl30, _
-            Me.textEdit17, Me.labelControl31, Me.lookUpEdit8, Me.labelControl32, Me.lookUpEdit9, Me.textEdit18, _
-            Me.labelControl33, Me.textEdit19, Me.labelControl34, Me.lookUpEdit10, Me.labelControl35, Me.textEdit20, _
+            Me.textEdit17, Me.labelControl31, Me.CcLookUp, Me.labelControl32, Me.ModeLookUp, Me.textEdit18, _
+            Me.labelControl33, Me.textEdit19, Me.labelControl34, Me.FilterLookUp, Me.labelControl35, Me.textEdit20, _
             Me.labelControl36, Me.textEdit21, Me.labelControl37, Me.checkEdit9, Me.groupControl10, Me.checkEdit10, _
             Me.labelControl38, Me.lookUpEdit11, Me.labelControl39, Me.lookUpEdit12, Me.groupControl11, Me.spinEdit5, _
             Me.label5, Me.groupControl12, Me.label6, Me.spinEdit6, Me.label7, Me.textEdit22, _

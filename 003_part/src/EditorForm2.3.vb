@@ -100,38 +100,38 @@ Partial Public NotInheritable Class EditorForm2
     ''' </summary>
     Private Sub ApplyControlTags()
         Try
-            ListLookUp1.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
-            GridHelper.BindLookUpFromFile(ListLookUp1, CStr(ListLookUp1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
+            lookUpEdit11.Tag = CallerVerifier.GetString2(-1142119886) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144221333), String.Empty, False) & CallerVerifier.GetString2(-1144218868)
+            GridHelper.BindLookUpFromFile(lookUpEdit11, CStr(lookUpEdit11.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223720), String.Empty, False, 12)
 
-            AltPriorityLookUp.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(AltPriorityLookUp, CStr(AltPriorityLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit12.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit12, CStr(lookUpEdit12.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
             ' PriorityLookUp and AltPriorityLookUp get identical Tag text and arguments, so both
             ' show the same list. The Country, State and ListLookUp3/4 pairs follow the same
             ' pattern.
-            PriorityLookUp.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(PriorityLookUp, CStr(PriorityLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit13.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit13, CStr(lookUpEdit13.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            ListLookUp2.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(ListLookUp2, CStr(ListLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit14.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit14, CStr(lookUpEdit14.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            AltCountryLookUp.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(AltCountryLookUp, CStr(AltCountryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit1.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit1, CStr(lookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            AltStateLookUp.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(AltStateLookUp, CStr(AltStateLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit2.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit2, CStr(lookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            CountryLookUp.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(CountryLookUp, CStr(CountryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit3.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit3, CStr(lookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            StateLookUp.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(StateLookUp, CStr(StateLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit4.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit4, CStr(lookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            ListLookUp3.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.Yes2 & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(ListLookUp3, CStr(ListLookUp3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit5.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.Yes2 & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit5, CStr(lookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            ListLookUp4.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.Yes2 & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(ListLookUp4, CStr(ListLookUp4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            lookUpEdit6.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.Yes2 & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(lookUpEdit6, CStr(lookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
             SearchLookUp1.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
             ' This is the only lookup filled from the database through its own grid view rather
@@ -143,8 +143,8 @@ Partial Public NotInheritable Class EditorForm2
             ModeLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144185672)
             GridHelper.BindLookUpFromFile(ModeLookUp, CStr(ModeLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            SortLookUp.Tag = CallerVerifier.GetString2(-1142094478) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1144900334)
-            GridHelper.BindLookUpFromFile(SortLookUp, CStr(SortLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
+            lookUpEdit7.Tag = CallerVerifier.GetString2(-1142094478) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1144900334)
+            GridHelper.BindLookUpFromFile(lookUpEdit7, CStr(lookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
 
             ' CcLookUp's Tag is a fixed string with no formatted label text.
             CcLookUp.Tag = CallerVerifier.GetString2(-1142094507)

@@ -98,14 +98,14 @@ Partial Public NotInheritable Class EditorForm2
                 FormLauncher.QuantityPrecision = RemarksText.EditValue
                 FormLauncher.UnitPrecision = NoteText.EditValue
                 MainMenuHelper.GetEditionName()
-                FormLauncher.IsFirstRun = BarCheckItem_HC.Checked
-                FormLauncher.ElapsedTicks = PageSpin.EditValue
+                FormLauncher.IsFirstRun = checkEdit8.Checked
+                FormLauncher.ElapsedTicks = spinEdit4.EditValue
                 FormLauncher.StatusFlag = FilterLookUp.EditValue
-                FormLauncher.MaxTextLength = SizeSpin.EditValue
+                FormLauncher.MaxTextLength = spinEdit5.EditValue
                 ' The field holds a percentage, stored as a fraction: for example, 15 becomes
                 ' 0.15.
                 FormLauncher.PendingAmount = SpinEdit_EsemenySzazalek.EditValue / 100
-                FormLauncher.ShowDetails = EnabledCheck.Checked
+                FormLauncher.ShowDetails = checkEdit9.Checked
                 MainMenuHelper.ProfileName = NameText.Text
                 MainMenuHelper.ApplicationPath = RecipientText.Text
                 MainMenuHelper.HostName = ZipText.Text

@@ -44,24 +44,24 @@ Partial Public NotInheritable Class EditorForm3
         Me.GeneralTab = New DevExpress.XtraTab.XtraTabPage()
         Me.GeneralGroup = New DevExpress.XtraEditors.GroupControl()
         Me.GeneralGroupLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GeneralNameEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox21 = New DevExpress.XtraEditors.TextEdit()
         Me.GeneralNameLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GeneralCodeEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.GeneralTitleEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox19 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox17 = New DevExpress.XtraEditors.TextEdit()
         Me.GeneralTitleLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GeneralDescriptionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox15 = New DevExpress.XtraEditors.TextEdit()
         Me.GeneralDescriptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GeneralDateEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox70 = New DevExpress.XtraEditors.TextEdit()
         Me.GeneralDateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GeneralOwnerEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox58 = New DevExpress.XtraEditors.TextEdit()
         Me.GeneralOwnerLabel = New DevExpress.XtraEditors.LabelControl()
         Me.DetailsTab = New DevExpress.XtraTab.XtraTabPage()
-        Me.DetailsValueEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox68 = New DevExpress.XtraEditors.TextEdit()
         Me.DetailsValueLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.DetailsCategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ItemLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.DetailsGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.DetailsFirstEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.DetailsSecondEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox66 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox54 = New DevExpress.XtraEditors.TextEdit()
         Me.DetailsFirstLabel = New DevExpress.XtraEditors.LabelControl()
         Me.DetailsSecondLabel = New DevExpress.XtraEditors.LabelControl()
         Me.DetailsThirdLabel = New DevExpress.XtraEditors.LabelControl()
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class EditorForm3
         Me.NotesSourceEdit = New DevExpress.XtraEditors.TextEdit()
         Me.NotesSourceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NotesGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.NotesBodyMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.Memo12 = New DevExpress.XtraEditors.MemoEdit()
         Me.NotesRefEdit = New DevExpress.XtraEditors.TextEdit()
         Me.NotesRefLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NotesVersionEdit = New DevExpress.XtraEditors.TextEdit()
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class EditorForm3
         Me.ContactSpinEdit = New DevExpress.XtraEditors.SpinEdit()
         Me.ContactFindButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ContactComboLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ContactComboBox = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.VehicleNumberCombo = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.ContactLastEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ContactLastLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FooterGroup = New DevExpress.XtraEditors.GroupControl()
@@ -263,23 +263,23 @@ Partial Public NotInheritable Class EditorForm3
         Me.MainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GeneralTab, Me.DetailsTab, Me.NotesTab, Me.OptionsTab, Me.ContactTab})
         Me.GeneralGroup.Name = "GeneralGroup"
         Me.GeneralGroupLabel.Name = "GeneralGroupLabel"
-        Me.GeneralNameEdit.Name = "GeneralNameEdit"
+        Me.TextBox21.Name = "GeneralNameEdit"
         Me.GeneralNameLabel.Name = "GeneralNameLabel"
-        Me.GeneralCodeEdit.Name = "GeneralCodeEdit"
-        Me.GeneralTitleEdit.Name = "GeneralTitleEdit"
+        Me.TextBox19.Name = "GeneralCodeEdit"
+        Me.TextBox17.Name = "GeneralTitleEdit"
         Me.GeneralTitleLabel.Name = "GeneralTitleLabel"
-        Me.GeneralDescriptionEdit.Name = "GeneralDescriptionEdit"
+        Me.TextBox15.Name = "GeneralDescriptionEdit"
         Me.GeneralDescriptionLabel.Name = "GeneralDescriptionLabel"
-        Me.GeneralDateEdit.Name = "GeneralDateEdit"
+        Me.TextBox70.Name = "GeneralDateEdit"
         Me.GeneralDateLabel.Name = "GeneralDateLabel"
-        Me.GeneralOwnerEdit.Name = "GeneralOwnerEdit"
+        Me.TextBox58.Name = "GeneralOwnerEdit"
         Me.GeneralOwnerLabel.Name = "GeneralOwnerLabel"
-        Me.DetailsValueEdit.Name = "DetailsValueEdit"
+        Me.TextBox68.Name = "DetailsValueEdit"
         Me.DetailsValueLabel.Name = "DetailsValueLabel"
-        Me.DetailsCategoryLookUp.Name = "DetailsCategoryLookUp"
+        Me.ItemLookUp.Name = "DetailsCategoryLookUp"
         Me.DetailsGroup.Name = "DetailsGroup"
-        Me.DetailsFirstEdit.Name = "DetailsFirstEdit"
-        Me.DetailsSecondEdit.Name = "DetailsSecondEdit"
+        Me.TextBox66.Name = "DetailsFirstEdit"
+        Me.TextBox54.Name = "DetailsSecondEdit"
         Me.DetailsFirstLabel.Name = "DetailsFirstLabel"
         Me.DetailsSecondLabel.Name = "DetailsSecondLabel"
         Me.DetailsThirdLabel.Name = "DetailsThirdLabel"
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class EditorForm3
         Me.NotesSourceEdit.Name = "NotesSourceEdit"
         Me.NotesSourceLabel.Name = "NotesSourceLabel"
         Me.NotesGroup.Name = "NotesGroup"
-        Me.NotesBodyMemo.Name = "NotesBodyMemo"
+        Me.Memo12.Name = "NotesBodyMemo"
         Me.NotesRefEdit.Name = "NotesRefEdit"
         Me.NotesRefLabel.Name = "NotesRefLabel"
         Me.NotesVersionEdit.Name = "NotesVersionEdit"
@@ -449,7 +449,7 @@ Partial Public NotInheritable Class EditorForm3
         Me.ContactSpinEdit.Name = "ContactSpinEdit"
         Me.ContactFindButton.Name = "ContactFindButton"
         Me.ContactComboLabel.Name = "ContactComboLabel"
-        Me.ContactComboBox.Name = "ContactComboBox"
+        Me.VehicleNumberCombo.Name = "ContactComboBox"
         Me.ContactLastEdit.Name = "ContactLastEdit"
         Me.ContactLastLabel.Name = "ContactLastLabel"
         Me.FooterGroup.Name = "FooterGroup"
@@ -460,10 +460,10 @@ Partial Public NotInheritable Class EditorForm3
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GeneralGroup, Me.GeneralGroupLabel, Me.GeneralNameEdit, Me.GeneralNameLabel, Me.GeneralCodeEdit, Me.GeneralTitleEdit, _
-            Me.GeneralTitleLabel, Me.GeneralDescriptionEdit, Me.GeneralDescriptionLabel, Me.GeneralDateEdit, Me.GeneralDateLabel, Me.GeneralOwnerEdit, _
-            Me.GeneralOwnerLabel, Me.DetailsValueEdit, Me.DetailsValueLabel, Me.DetailsCategoryLookUp, Me.DetailsGroup, Me.DetailsFirstEdit, _
-            Me.DetailsSecondEdit, Me.DetailsFirstLabel, Me.DetailsSecondLabel, Me.DetailsThirdLabel, Me.DetailsFourthLabel, Me.DetailsThirdEdit, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GeneralGroup, Me.GeneralGroupLabel, Me.TextBox21, Me.GeneralNameLabel, Me.TextBox19, Me.TextBox17, _
+            Me.GeneralTitleLabel, Me.TextBox15, Me.GeneralDescriptionLabel, Me.TextBox70, Me.GeneralDateLabel, Me.TextBox58, _
+            Me.GeneralOwnerLabel, Me.TextBox68, Me.DetailsValueLabel, Me.ItemLookUp, Me.DetailsGroup, Me.TextBox66, _
+            Me.TextBox54, Me.DetailsFirstLabel, Me.DetailsSecondLabel, Me.DetailsThirdLabel, Me.DetailsFourthLabel, Me.DetailsThirdEdit, _
             Me.DetailsFourthEdit, Me.DetailsFifthEdit, Me.DetailsSixthEdit, Me.DetailsFifthLabel, Me.DetailsSeventhEdit, Me.DetailsSixthLabel, _
             Me.DetailsEighthEdit, Me.DetailsSeventhLabel, Me.PhotoGroup, Me.PhotoPathEdit, Me.PhotoPicture, Me.PhotoBrowseButton, _
             Me.PhotoCaptionEdit, Me.PhotoCaptionLabel, Me.PhotoCreditEdit, Me.PhotoCreditLabel, Me.PhotoSizeEdit, Me.PhotoSizeLabel, _
@@ -472,7 +472,7 @@ Partial Public NotInheritable Class EditorForm3
             Me.LinksRemoveButton, Me.LinksFirstLink, Me.LinksSecondLink, Me.LinksOpenButton, Me.LinksCopyButton, Me.LinksUrlEdit, _
             Me.LinksUrlLabel, Me.LinksTitleEdit, Me.LinksTitleLabel, Me.LinksNoteEdit, Me.LinksNoteLabel, Me.NotesSubjectEdit, _
             Me.NotesSubjectLabel, Me.NotesBodyLabel, Me.NotesAuthorEdit, Me.NotesAuthorLabel, Me.NotesDateEdit, Me.NotesTimeEdit, _
-            Me.NotesTimeLabel, Me.NotesSourceEdit, Me.NotesSourceLabel, Me.NotesGroup, Me.NotesBodyMemo, Me.NotesRefEdit, _
+            Me.NotesTimeLabel, Me.NotesSourceEdit, Me.NotesSourceLabel, Me.NotesGroup, Me.Memo12, Me.NotesRefEdit, _
             Me.NotesRefLabel, Me.NotesVersionEdit, Me.NotesVersionLabel, Me.NotesStatusEdit, Me.NotesStatusLabel, Me.NotesPriorityEdit, _
             Me.NotesPriorityLabel, Me.NotesCategoryEdit, Me.NotesCategoryLabel, Me.NotesSaveButton, Me.NotesCancelButton, Me.NotesResetButton, _
             Me.NotesPreviewButton, Me.OptionsGroup, Me.OptionsApplyButton, Me.OptionsEnabledCheck, Me.OptionsEnabledLabel, Me.OptionsModeLookUp, _
@@ -491,7 +491,7 @@ Partial Public NotInheritable Class EditorForm3
             Me.ContactRegionLabel, Me.ContactPostEdit, Me.ContactMobileEdit, Me.ContactHomeEdit, Me.ContactWorkEdit, Me.ContactMobileLabel, _
             Me.ContactHomeLabel, Me.ContactWorkLabel, Me.ContactAltEdit, Me.ContactAltLabel, Me.ContactLookUpLabel, Me.ContactLookUp, _
             Me.ContactSearchLabel, Me.ContactSearchEdit, Me.ContactGridLabel, Me.ContactSearchLookUp, Me.ContactSpinLabel, Me.ContactSpinEdit, _
-            Me.ContactFindButton, Me.ContactComboLabel, Me.ContactComboBox, Me.ContactLastEdit, Me.ContactLastLabel, Me.FooterGroup, _
+            Me.ContactFindButton, Me.ContactComboLabel, Me.VehicleNumberCombo, Me.ContactLastEdit, Me.ContactLastLabel, Me.FooterGroup, _
             Me.FooterAgreeCheck, Me.FooterAgreeLabel, Me.FooterNoteEdit, Me.MainTabs})
         Me.Controls.Add(layout)
         Me.Controls.Add(Me.TopDock)

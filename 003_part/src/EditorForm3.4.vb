@@ -11,17 +11,17 @@ Partial Public NotInheritable Class EditorForm3
             ' If the JSON fails to parse, the catch shows the alert. Fields already filled before
             ' the failure keep their new values.
             Dim settings As InvoiceModels.ConnectionSettings = JsonConvert.DeserializeObject(Of InvoiceModels.ConnectionSettings)(Memo12.Text)
-            TextBox13.Text = settings.Ylida_Username
+            DetailsThirdEdit.Text = settings.Ylida_Username
             TextBox21.Text = settings.Ylida_Password
             TextBox19.Text = settings.Ylida_URLInvoice
             TextBox17.Text = settings.Ylida_URLInvoiceUpload
             TextBox15.Text = settings.Ylida_URLInvoiceStatus
             CodeText.Text = settings.Ylida_URLsign
-            TextBox72.Text = settings.ESKAP_Username
+            DetailsFourthEdit.Text = settings.ESKAP_Username
             TextBox70.Text = settings.ESKAP_Password
             TextBox58.Text = settings.ESKAP_Token
-            TextBox56.Text = settings.ESKAP_customers_id
-            TextBox52.Text = settings.ESKAP_recipient_email
+            DetailsFifthEdit.Text = settings.ESKAP_customers_id
+            PhotoLinkEdit.Text = settings.ESKAP_recipient_email
             TextBox68.Text = settings.ESKAP_FetchCustomerInfo
             TextBox66.Text = settings.ESKAP_One_Call_Send
             SendMyDataXmlText.Text = settings.ESKAP_Send_MyDataXML
@@ -31,7 +31,7 @@ Partial Public NotInheritable Class EditorForm3
             ' A bad stored value here is skipped, so the editor keeps its previous value and the
             ' Parochos fields below still load.
             Try
-                PaymentCheckAmountEdit.EditValue = settings.ESKAP_PliromesCheckPoso
+                LinksUrlEdit.EditValue = settings.ESKAP_PliromesCheckPoso
             Catch ex As Exception
             End Try
             ' The Parochos password is held in EmailText and the key in CityText.
@@ -58,17 +58,17 @@ Partial Public NotInheritable Class EditorForm3
             ' assigned here gets its constructor value, so a load followed by a save keeps only
             ' what the form shows.
             Dim settings As New InvoiceModels.ConnectionSettings()
-            settings.Ylida_Username = TextBox13.Text
+            settings.Ylida_Username = DetailsThirdEdit.Text
             settings.Ylida_Password = TextBox21.Text
             settings.Ylida_URLInvoice = TextBox19.Text
             settings.Ylida_URLInvoiceUpload = TextBox17.Text
             settings.Ylida_URLInvoiceStatus = TextBox15.Text
             settings.Ylida_URLsign = CodeText.Text
-            settings.ESKAP_Username = TextBox72.Text
+            settings.ESKAP_Username = DetailsFourthEdit.Text
             settings.ESKAP_Password = TextBox70.Text
             settings.ESKAP_Token = TextBox58.Text
-            settings.ESKAP_customers_id = TextBox56.Text
-            settings.ESKAP_recipient_email = TextBox52.Text
+            settings.ESKAP_customers_id = DetailsFifthEdit.Text
+            settings.ESKAP_recipient_email = PhotoLinkEdit.Text
             settings.ESKAP_FetchCustomerInfo = TextBox68.Text
             settings.ESKAP_One_Call_Send = TextBox66.Text
             settings.ESKAP_Send_MyDataXML = SendMyDataXmlText.Text
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class EditorForm3
             ' A failing CInt leaves this one member at its constructor value and lets the rest of
             ' the save continue.
             Try
-                settings.ESKAP_PliromesCheckPoso = CInt(PaymentCheckAmountEdit.EditValue)
+                settings.ESKAP_PliromesCheckPoso = CInt(LinksUrlEdit.EditValue)
             Catch ex As Exception
             End Try
             settings.Parochos_Username = ParochosUserText.Text
@@ -109,20 +109,20 @@ Partial Public NotInheritable Class EditorForm3
         Try
             ' Lookup editors receive the stored nullable ids directly. An id missing from the
             ' lookup source may not display a value.
-            Dim settings As InvoiceModels.Settings2 = JsonConvert.DeserializeObject(Of InvoiceModels.Settings2)(Memo42.Text)
+            Dim settings As InvoiceModels.Settings2 = JsonConvert.DeserializeObject(Of InvoiceModels.Settings2)(OptionsNotesMemo.Text)
             LookUpBox32.EditValue = settings.AD_FPA_EKTOS_Id_Default
-            CheckBox36.Checked = settings.AD_ZeroNetValueNoSent
-            CheckBox38.Checked = settings.AD_GroupingDetails
-            CommentsSendCheck.Checked = settings.AD_CommentsSend
-            CheckBox30.Checked = settings.AD_AutoFilterLinks
-            DaysBeforeEdit.EditValue = settings.AD_DaysBefore
+            OptionsEnabledCheck.Checked = settings.AD_ZeroNetValueNoSent
+            OptionsFirstCheck.Checked = settings.AD_GroupingDetails
+            OptionsSecondCheck.Checked = settings.AD_CommentsSend
+            OptionsThirdCheck.Checked = settings.AD_AutoFilterLinks
+            DetailsSixthEdit.EditValue = settings.AD_DaysBefore
             DclUrlText.Text = settings.URL_DCL
             VehicleNumberCombo.Text = settings.VehicleNumber
-            TypeLookUp.EditValue = settings.DCL_TypeCompany
+            OptionsModeLookUp.EditValue = settings.DCL_TypeCompany
             SearchText.Text = settings.DCL_FIMNumber
             ItemLookUp.EditValue = settings.DCL_PelatisDefault
             FilterText.Text = settings.URL_transfer
-            ActiveCheck.Checked = settings.AD_ExportXML
+            FooterAgreeCheck.Checked = settings.AD_ExportXML
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144025412) & ex.Message.ToString(), 10000)
         End Try
@@ -135,21 +135,21 @@ Partial Public NotInheritable Class EditorForm3
             ' constructor value. DirectCast needs a boxed Integer or Nothing, and any other boxed
             ' type throws, which aborts the whole save and leaves Memo42 unchanged.
             If GridHelper.ValidateLookUpEdit(LookUpBox32, String.Empty, False, False) Then settings.AD_FPA_EKTOS_Id_Default = DirectCast(LookUpBox32.EditValue, Integer?)
-            settings.AD_ZeroNetValueNoSent = CheckBox36.Checked
-            settings.AD_GroupingDetails = CheckBox38.Checked
-            settings.AD_CommentsSend = CommentsSendCheck.Checked
-            settings.AD_AutoFilterLinks = CheckBox30.Checked
+            settings.AD_ZeroNetValueNoSent = OptionsEnabledCheck.Checked
+            settings.AD_GroupingDetails = OptionsFirstCheck.Checked
+            settings.AD_CommentsSend = OptionsSecondCheck.Checked
+            settings.AD_AutoFilterLinks = OptionsThirdCheck.Checked
             ' CInt turns an empty (Nothing) value into 0.
-            settings.AD_DaysBefore = CInt(DaysBeforeEdit.EditValue)
+            settings.AD_DaysBefore = CInt(DetailsSixthEdit.EditValue)
             settings.URL_DCL = DclUrlText.Text
             settings.VehicleNumber = VehicleNumberCombo.Text
-            If GridHelper.ValidateLookUpEdit(TypeLookUp, String.Empty, False, False) Then settings.DCL_TypeCompany = DirectCast(TypeLookUp.EditValue, Integer?)
+            If GridHelper.ValidateLookUpEdit(OptionsModeLookUp, String.Empty, False, False) Then settings.DCL_TypeCompany = DirectCast(OptionsModeLookUp.EditValue, Integer?)
             settings.DCL_FIMNumber = SearchText.Text
             If GridHelper.ValidateSearchLookUpEdit(ItemLookUp, String.Empty, False, False) Then settings.DCL_PelatisDefault = DirectCast(ItemLookUp.EditValue, Integer?)
             settings.URL_transfer = FilterText.Text
-            settings.AD_ExportXML = ActiveCheck.Checked
-            Memo42.Text = JsonConvert.SerializeObject(settings)
-            FormLauncher.PostingGroup = Memo42.Text
+            settings.AD_ExportXML = FooterAgreeCheck.Checked
+            OptionsNotesMemo.Text = JsonConvert.SerializeObject(settings)
+            FormLauncher.PostingGroup = OptionsNotesMemo.Text
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144025412) & ex.Message.ToString(), 10000)
         End Try
@@ -187,15 +187,15 @@ Partial Public NotInheritable Class EditorForm3
     End Sub
 
     Private Sub FillDefaultLabels(sender As Object, e As EventArgs)
-        TextEdit25.Text = CallerVerifier.GetString2(-1142037362)
-        TextEdit23.Text = CallerVerifier.GetString2(-1142037379)
-        TextEdit21.Text = CallerVerifier.GetString2(-1142037459)
-        TextEdit19.Text = CallerVerifier.GetString2(-1142037016)
-        TextEdit65.Text = CallerVerifier.GetString2(-1142037079)
-        TextEdit63.Text = CallerVerifier.GetString2(-1142037098)
-        TextBox09.Text = CallerVerifier.GetString2(-1142037180)
-        TextBox07.Text = CallerVerifier.GetString2(-1142037240)
-        TextEdit79.Text = CallerVerifier.GetString2(-1142036750)
+        DetailsSeventhEdit.Text = CallerVerifier.GetString2(-1142037362)
+        DetailsEighthEdit.Text = CallerVerifier.GetString2(-1142037379)
+        PhotoPathEdit.Text = CallerVerifier.GetString2(-1142037459)
+        PhotoCaptionEdit.Text = CallerVerifier.GetString2(-1142037016)
+        PhotoCreditEdit.Text = CallerVerifier.GetString2(-1142037079)
+        PhotoSizeEdit.Text = CallerVerifier.GetString2(-1142037098)
+        PhotoFormatEdit.Text = CallerVerifier.GetString2(-1142037180)
+        PhotoDateEdit.Text = CallerVerifier.GetString2(-1142037240)
+        PhotoNoteEdit.Text = CallerVerifier.GetString2(-1142036750)
         DclUrlText.Text = CallerVerifier.GetString2(-1142036805)
         FilterText.Text = CallerVerifier.GetString2(-1142036845)
     End Sub
@@ -205,21 +205,21 @@ Partial Public NotInheritable Class EditorForm3
     End Sub
 
     Private Sub FillPlaceholderTexts(sender As Object, e As EventArgs)
-        TextEdit25.Text = CallerVerifier.GetString2(-1144324776)
-        TextEdit23.Text = CallerVerifier.GetString2(-1144324852)
-        TextEdit21.Text = CallerVerifier.GetString2(-1144324367)
-        TextEdit19.Text = CallerVerifier.GetString2(-1144324431)
-        TextEdit65.Text = CallerVerifier.GetString2(-1144324482)
-        TextEdit63.Text = CallerVerifier.GetString2(-1144324552)
-        TextBox09.Text = CallerVerifier.GetString2(-1142036873)
-        TextBox07.Text = CallerVerifier.GetString2(-1142036953)
-        TextEdit79.Text = CallerVerifier.GetString2(-1142036971)
+        DetailsSeventhEdit.Text = CallerVerifier.GetString2(-1144324776)
+        DetailsEighthEdit.Text = CallerVerifier.GetString2(-1144324852)
+        PhotoPathEdit.Text = CallerVerifier.GetString2(-1144324367)
+        PhotoCaptionEdit.Text = CallerVerifier.GetString2(-1144324431)
+        PhotoCreditEdit.Text = CallerVerifier.GetString2(-1144324482)
+        PhotoSizeEdit.Text = CallerVerifier.GetString2(-1144324552)
+        PhotoFormatEdit.Text = CallerVerifier.GetString2(-1142036873)
+        PhotoDateEdit.Text = CallerVerifier.GetString2(-1142036953)
+        PhotoNoteEdit.Text = CallerVerifier.GetString2(-1142036971)
         DclUrlText.Text = CallerVerifier.GetString2(-1142036525)
         FilterText.Text = CallerVerifier.GetString2(-1142036553)
     End Sub
 
     Private Sub FocusOutputField(sender As Object, e As EventArgs)
-        AppHelper.TogglePasswordMask(TextEdit18)
+        AppHelper.TogglePasswordMask(PhotoTagEdit)
     End Sub
 
     ''' <summary>
@@ -235,25 +235,25 @@ Partial Public NotInheritable Class EditorForm3
                 NotesText.Visible = Not NotesText.Visible
                 ZipText.Visible = Not ZipText.Visible
                 StateText.Visible = Not StateText.Visible
-                RoleLabel.Visible = Not RoleLabel.Visible
-                AccessTokenLabel.Visible = Not AccessTokenLabel.Visible
-                RefreshTokenLabel.Visible = Not RefreshTokenLabel.Visible
+                GeneralGroupLabel.Visible = Not GeneralGroupLabel.Visible
+                GeneralNameLabel.Visible = Not GeneralNameLabel.Visible
+                GeneralTitleLabel.Visible = Not GeneralTitleLabel.Visible
             ElseIf e.KeyCode = Keys.D And e.Alt And e.Shift Then
                 DefaultCodeText.Text = CallerVerifier.GetString2(-1144387190)
-                TextEdit18.Text = CallerVerifier.GetString2(-1142036632)
-                TextEdit59.Text = CallerVerifier.GetString2(-1143475448)
+                PhotoTagEdit.Text = CallerVerifier.GetString2(-1142036632)
+                LinksTitleEdit.Text = CallerVerifier.GetString2(-1143475448)
                 FillDefaultLabels(Nothing, Nothing)
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142036671), 5000)
             ElseIf e.KeyCode = Keys.I And e.Alt And e.Shift Then
-                TextBox13.Text = CallerVerifier.GetString2(-1142036316)
+                DetailsThirdEdit.Text = CallerVerifier.GetString2(-1142036316)
                 TextBox21.Text = CallerVerifier.GetString2(-1142036342)
                 ApplyDclUrlDefaults(Nothing, Nothing)
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142036671), 5000)
             ElseIf e.KeyCode = Keys.E And e.Alt And e.Shift Then
-                TextBox72.Text = CallerVerifier.GetString2(-1144076613)
+                DetailsFourthEdit.Text = CallerVerifier.GetString2(-1144076613)
                 TextBox70.Text = CallerVerifier.GetString2(-1142036332)
                 TextBox58.Text = CallerVerifier.GetString2(-1142036379)
-                TextBox56.Text = CallerVerifier.GetString2(-1143329981)
+                DetailsFifthEdit.Text = CallerVerifier.GetString2(-1143329981)
                 FillEskapEndpoints(Nothing, Nothing)
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142036671), 5000)
             ElseIf e.KeyCode = Keys.P And e.Alt And e.Shift Then

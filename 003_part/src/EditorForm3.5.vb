@@ -19,7 +19,7 @@ Partial Public NotInheritable Class EditorForm3
             If InvoiceModels.Settings.ESKAP_Cookie Is Nothing Then InvoiceModels.LoadSettings(FormLauncher.DocumentType)
             ' The fields are checked in order and the first empty one stops the lookup, so no
             ' request is sent with missing data.
-            If Not CBool(AppHelper.CheckTextRequired(Me.TextBox72, CallerVerifier.GetString2(-1144134800))) Then Return String.Empty
+            If Not CBool(AppHelper.CheckTextRequired(Me.DetailsFourthEdit, CallerVerifier.GetString2(-1144134800))) Then Return String.Empty
             If Not CBool(AppHelper.CheckTextRequired(Me.TextBox70, CallerVerifier.GetString2(-1144134847))) Then Return String.Empty
             If Not CBool(AppHelper.CheckTextRequired(Me.TextBox58, CallerVerifier.GetString2(-1142092603))) Then Return String.Empty
             ' These settings are process-wide and also affect every later request made by the
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class EditorForm3
                     ' Προσθήκη του Cookie στην αίτηση αν το `cookie` δεν είναι άδειο
                     If Not String.IsNullOrWhiteSpace(InvoiceModels.Settings.ESKAP_Cookie) Then request.Headers.TryAddWithoutValidation(CallerVerifier.GetString2(-1144063519), InvoiceModels.Settings.ESKAP_Cookie)
                     ' Δημιουργία του περιεχομένου της αίτησης
-                    Dim companyTrimmed As String = Uri.EscapeDataString(Me.TextBox72.Text.Trim()) ' UrlEncode
+                    Dim companyTrimmed As String = Uri.EscapeDataString(Me.DetailsFourthEdit.Text.Trim()) ' UrlEncode
                     ' Escaping keeps a value containing & or = inside its own field, e.g. "A&B" is
                     ' sent as "A%26B".
                     Dim afmTrimmed As String = Uri.EscapeDataString(Me.TextBox70.Text.Trim()) ' UrlEncode
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class EditorForm3
                         Return m1
                     End If
                     ' On a refresh the customer number already in the field is kept.
-                    If Not isRefresh Then Me.TextBox56.Text = CStr(root.Data(0).customers_id)
+                    If Not isRefresh Then Me.DetailsFifthEdit.Text = CStr(root.Data(0).customers_id)
                     Dim m2 As String = String.Empty
                     ' Only the first record is shown, even when several match.
                     m2 = CallerVerifier.GetString2(-1143649322) + root.Data(0).entry_company + CallerVerifier.GetString2(-1144028711)
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class EditorForm3
 
     Private Async Sub Customer_FormClosing(sender As Object, e As EventArgs)
         Try
-            Dim lg As Boolean = Await DataImporter.ProcessRequestAsync(Me.txtUserName.Text, Me.TextEdit18.Text, True, True)
+            Dim lg As Boolean = Await DataImporter.ProcessRequestAsync(Me.txtUserName.Text, Me.PhotoTagEdit.Text, True, True)
             If lg = False Then Return
         Catch ex As Exception
         End Try

@@ -16,24 +16,24 @@ Partial Class EditorForm3
     Friend WithEvents GeneralTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents GeneralGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GeneralGroupLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GeneralNameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox21 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GeneralNameLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GeneralCodeEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GeneralTitleEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GeneralTitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GeneralDescriptionEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox15 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GeneralDescriptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GeneralDateEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox70 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GeneralDateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GeneralOwnerEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox58 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GeneralOwnerLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents DetailsValueEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox68 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DetailsValueLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DetailsCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ItemLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents DetailsFirstEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents DetailsSecondEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox66 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextBox54 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DetailsFirstLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DetailsSecondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DetailsThirdLabel As DevExpress.XtraEditors.LabelControl

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class EditorForm3
     Friend WithEvents NotesSourceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesSourceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NotesGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents NotesBodyMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents Memo12 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents NotesRefEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesRefLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NotesVersionEdit As DevExpress.XtraEditors.TextEdit
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class EditorForm3
     Friend WithEvents ContactSpinEdit As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents ContactFindButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ContactComboLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ContactComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents VehicleNumberCombo As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents ContactLastEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ContactLastLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FooterGroup As DevExpress.XtraEditors.GroupControl

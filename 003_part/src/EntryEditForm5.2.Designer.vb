@@ -8,6 +8,6 @@ Partial NotInheritable Class EntryEditForm5
     Friend WithEvents EndTimeEdit As DevExpress.XtraEditors.TimeEdit
     Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents EndLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents LinesGridControl As DevExpress.XtraGrid.GridControl
     Friend WithEvents FilterItem As DevExpress.XtraBars.BarCheckItem
 End Class

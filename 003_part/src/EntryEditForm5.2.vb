@@ -93,7 +93,7 @@ Partial Public NotInheritable Class EntryEditForm5
             ' set in place and only the category is skipped.
             Try
                 If _mode = 0 Then
-                    BeginDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
+                    SecondDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
                     BeginTimeEdit.Time = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
                     ' The interval end goes into EndDateEdit and StartTimeEdit.
                     EndDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.End
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class EntryEditForm5
                 Else
                     ' Outside mode 0, begin and end both start at the current moment, giving a
                     ' zero-length interval.
-                    BeginDateEdit.DateTime = Now.Date
+                    SecondDateEdit.DateTime = Now.Date
                     BeginTimeEdit.Time = Now
                     EndDateEdit.DateTime = Now.Date
                     StartTimeEdit.Time = Now

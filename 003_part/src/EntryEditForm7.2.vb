@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class EntryEditForm7
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents filterEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DifferenceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents GetLookupGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DescriptionLabel1 As DevExpress.XtraEditors.LabelControl
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class EntryEditForm7
     Private Function ValidateInput() As Boolean
         Try
             ' A zero amount is rejected before any lookup is checked.
-            If TextEdit30.EditValue = 0 Then
+            If TextEdit44.EditValue = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144340582)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -251,10 +251,10 @@ Partial Public NotInheritable Class EntryEditForm7
     ''' </summary>
     Private Sub ClearInputs()
 
-        TextEdit10.Text = String.Empty
+        TextEdit67.Text = String.Empty
         TextEdit8.Text = String.Empty
 
-        PictureEdit13.Image = ImageResources.GetBitmap0142()
+        CodeEdit.Image = ImageResources.GetBitmap0142()
         PictureEdit14.Image = ImageResources.GetBitmap0142()
     End Sub
 

@@ -147,7 +147,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     End If
 
 
-                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144252568) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + DiscountEdit.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
+                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144185606) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144252568) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + TextEdit7.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144354416)
 
                     sqlCmd.CommandText = SQLString
                     sqlCmd.ExecuteNonQuery()
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         Selected.Add(ChekLastId)
 
                         If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(RateLabel1.Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(LabelControl1.Text)), Currency)
                             If SQLString.Length > 0 Then
                                 sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
                             End If
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
 
                         If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(DiscountEdit.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(TextEdit7.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
                             If SQLString.Length > 0 Then
                                 sqlCmd.CommandText = SQLString : sqlCmd.ExecuteNonQuery()
                             End If
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     End If
 
 
-                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144349246) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + DiscountEdit.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144349224)
+                    SQLString = CallerVerifier.GetString2(-1144354715) & ObjectId.ToString & CallerVerifier.GetString2(-1144066343) & ObjectType.ToString & CallerVerifier.GetString2(-1144120393) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SQLCount) & CallerVerifier.GetString2(-1144016215) & IIf(LastDocIn = 0, CallerVerifier.GetString2(-1144224437), LastDocIn.ToString) & CallerVerifier.GetString2(-1144349237) & AppHelper.SwapDayMonthFormat(DateEdit1.Text) & CallerVerifier.GetString2(-1144349246) & TimeEdit1.Text & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(company) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(magazin) & CallerVerifier.GetString2(-1144016215) & IIf(DocId = 0, CallerVerifier.GetString2(-1144224437), DocId.ToString) & CallerVerifier.GetString2(-1144066343) & LookUpEdit3.EditValue & CallerVerifier.GetString2(-1144066343) & TypePayment & CallerVerifier.GetString2(-1144066343) & DebitAccount & CallerVerifier.GetString2(-1144066343) & IIf(DebitAccount = CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144099316), AppHelper.NormalizeDecimalPoint(CStr(TextEdit1.EditValue + TextEdit9.EditValue + TextEdit7.EditValue + GetTextEdit54().EditValue))) & CallerVerifier.GetString2(-1144066343) & IIf(MemoEdit1.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(MemoEdit1.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144349224)
 
                     accessCommand.CommandText = SQLString
                     accessCommand.ExecuteNonQuery()
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         Selected.Add(ChekLastId)
 
                         If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(RateLabel1.Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, TextEdit5.Text, TextEdit3.Text, 1, CDec(TextEdit1.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(LabelControl1.Text)), Currency)
                             If SQLString.Length > 0 Then
                                 accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                             End If
@@ -536,7 +536,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
 
                         If GridHelper.ValidateSearchLookUpEdit(GetSearchLookUp(), String.Empty, False, False) Then
-                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(DiscountEdit.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowDt, GetTextEdit69().Text, GetTextEdit71().Text, 1, CDec(TextEdit7.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel64().Text)), Currency)
                             If SQLString.Length > 0 Then
                                 accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                             End If

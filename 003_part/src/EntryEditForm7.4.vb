@@ -200,18 +200,18 @@ Partial Public NotInheritable Class EntryEditForm7
     End Sub
 
     Private Sub OnPrimaryLookupChanged(sender As Object, e As EventArgs)
-        LoadLookupDetails(SearchLookUpEdit1, TextEdit5, SearchLookUpEdit5, Label2, acoo)
+        LoadLookupDetails(SearchLookUpEdit1, TextEdit5, SearchLookUpEdit5, GetLabel4, acoo)
     End Sub
 
     Private Sub UpdatePriceText()
         Try
             If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit4, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) Then
-                Label3.Text = ComputeAmount(acow, CInt(SearchLookUpEdit3.EditValue)).ToString
+                GetLabel2.Text = ComputeAmount(acow, CInt(SearchLookUpEdit3.EditValue)).ToString
             Else
-                Label3.Text = CallerVerifier.GetString2(-1144099316)
+                GetLabel2.Text = CallerVerifier.GetString2(-1144099316)
             End If
         Catch
-            Label3.Text = CallerVerifier.GetString2(-1144099316)
+            GetLabel2.Text = CallerVerifier.GetString2(-1144099316)
         End Try
     End Sub
 

@@ -229,7 +229,7 @@ Partial Public NotInheritable Class EntryEditForm7
     ''' is read at call time, so it reflects the last LoadSecondRecord run.
     ''' </summary>
     Private Sub RecalculateFirst(ByVal sender As Object, ByVal e As EventArgs)
-        Call LoadLookupDetails(SecondItemLookUp, TextEdit6, SearchLookUpEdit4, SecondItemLabel, isLastLiterBase2)
+        Call LoadLookupDetails(SecondItemLookUp, TextEdit6, SearchLookUpEdit4, ItemLabel1, isLastLiterBase2)
     End Sub
 
     ''' <summary>

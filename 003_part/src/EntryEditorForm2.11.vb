@@ -132,7 +132,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
 
-            Dim frm As New CodeEntryForm2(1, NameTextEdit.Text)
+            Dim frm As New CodeEntryForm2(1, TextEdit12.Text)
 
 
             frm.Show(Me)
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             ' If the conversion throws, GetTextBox12 keeps its previous text and no message
             ' appears.
-            GetTextBox12.Text = NumberToWords.SpellOutDigits(GetTextEdit23.Text)
+            TextEdit27.Text = NumberToWords.SpellOutDigits(GetTextEdit23.Text)
 
         Catch ex As Exception
         End Try
@@ -210,13 +210,13 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub ShowLookupDialogA(sender As Object, e As EventArgs)
         ' A DBNull value is sent as 0. IIf evaluates both branches, which is harmless here because
         ' both are plain reads. Nothing, as opposed to DBNull, is passed through unchanged.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GroupLookUp1, 350, 600, IIf(IsDBNull(GroupLookUp1.EditValue), 0, GroupLookUp1.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), LookUpEdit15, 350, 600, IIf(IsDBNull(LookUpEdit15.EditValue), 0, LookUpEdit15.EditValue), Nothing, 70)
     End Sub
     Private Sub ShowLookupDialogB(sender As Object, e As EventArgs)
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GetComboBox2, 350, 600, IIf(IsDBNull(GetComboBox2.EditValue), 0, GetComboBox2.EditValue), Nothing, 70)
     End Sub
     Private Sub ShowLookupDialogC(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), GroupLookUp3, 350, 600, IIf(IsDBNull(GroupLookUp3.EditValue), 0, GroupLookUp3.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), LookUpEdit16, 350, 600, IIf(IsDBNull(LookUpEdit16.EditValue), 0, LookUpEdit16.EditValue), Nothing, 70)
     End Sub
 
     Private Sub OnFilterChanged2(sender As Object, e As EventArgs)
@@ -273,8 +273,8 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880810)) = False Then
                 ' Same -1 fallback as in OpenLinkedFormA.
-                Dim Codigo As Integer = DataAccess2.ToIntOrDefault(LinkedLookUp.EditValue, -1)
-                Dim frm As New GridEditorForm17(CallerVerifier.GetString2(-1144101327), [String].Empty, [String].Empty, Codigo, True, True, True, LinkedLookUp, Nothing)
+                Dim Codigo As Integer = DataAccess2.ToIntOrDefault(LookUpEdit17.EditValue, -1)
+                Dim frm As New GridEditorForm17(CallerVerifier.GetString2(-1144101327), [String].Empty, [String].Empty, Codigo, True, True, True, LookUpEdit17, Nothing)
                 AddOwnedForm(frm)
                 frm.Show()
             End If
@@ -315,16 +315,16 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             ' Only columns whose Tag is an Int32 limit input length. Other columns leave the
             ' editor's MaxLength as it is.
-            If TypeOf DetailGridView.FocusedColumn.Tag Is Int32 Then
+            If TypeOf GetDetailGridView.FocusedColumn.Tag Is Int32 Then
 
-                If TypeOf DetailGridView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
+                If TypeOf GetDetailGridView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
 
 
-                    Dim masterfile = CType(DetailGridView.ActiveEditor, DevExpress.XtraEditors.TextEdit).Properties
+                    Dim masterfile = CType(GetDetailGridView.ActiveEditor, DevExpress.XtraEditors.TextEdit).Properties
 
                     ' The sign of the tag is dropped, so a Tag of -40 and a Tag of 40 both give a
                     ' MaxLength of 40.
-                    masterfile.MaxLength = System.Math.Abs(DetailGridView.FocusedColumn.Tag)
+                    masterfile.MaxLength = System.Math.Abs(GetDetailGridView.FocusedColumn.Tag)
 
                 End If
             End If
@@ -338,10 +338,10 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub ApplyNameOrWarn(sender As Object, e As EventArgs)
         Try
             ' An empty name shows a warning instead of opening the note form.
-            If AppHelper.IsNullOrEmptyValue(NameTextEdit.Text) = True Then
+            If AppHelper.IsNullOrEmptyValue(TextEdit12.Text) = True Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142126131), 10000)
             Else
-                DataImporter.ShowNoteForm(CallerVerifier.GetString2(-1144099316), NameTextEdit.Text)
+                DataImporter.ShowNoteForm(CallerVerifier.GetString2(-1144099316), TextEdit12.Text)
             End If
         Catch ex As Exception
         End Try
@@ -564,7 +564,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             ' The button is disabled so that a second click cannot start another open while this
             ' one is running.
-            GetActionButton13.Enabled = False
+            Button6.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) = False Then
 
@@ -580,7 +580,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Finally
             ' The button is re-enabled whether or not the form opened, so it cannot stay disabled
             ' after a failure.
-            GetActionButton13.Enabled = True
+            Button6.Enabled = True
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub

@@ -1,57 +1,57 @@
 Partial Class EntryEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents LookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents Label16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLookUp12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDate02 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetSortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit12 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ToolbarButton10 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Label17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TabPage3 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents Button5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLookUpEdit29 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCommandButton8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetTextEdit45 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLabel8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetButton4 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp22 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Button6 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit5 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents Button7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSimpleButton31 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit6 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents TextEdit14 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ToolbarButton11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents TextEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLookUp4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTextEdit51 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetBarButton01 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetTextEdit54 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label21 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTotalEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label22 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox6 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Button8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetSimpleButton34 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit7 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TabPage4 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPage5 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents Label25 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label26 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ToolbarButton12 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GroupBox1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetTextBox10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetBarButton05 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetGroup2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ToolbarSubItem1 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ToolbarButton13 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarButton14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetCommandButton20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSubMenu1 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton15 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton16 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents LookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp6 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label28 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ToolbarButton17 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TabPage6 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GroupBox2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents Panel1 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents Button9 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Button10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Button11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetGroup1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetTotalsPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GetButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetButton32 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetActionButton5 As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -116,93 +116,93 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.LookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.DateEdit1 = New DevExpress.XtraEditors.DateEdit()
-        Me.Label16 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLookUp12 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetDate02 = New DevExpress.XtraEditors.DateEdit()
+        Me.GetSortLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit12 = New DevExpress.XtraEditors.TextEdit()
-        Me.LookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.ToolbarButton10 = New DevExpress.XtraBars.BarButtonItem()
-        Me.TextEdit13 = New DevExpress.XtraEditors.TextEdit()
-        Me.Label17 = New DevExpress.XtraEditors.LabelControl()
-        Me.TabPage3 = New DevExpress.XtraTab.XtraTabPage()
-        Me.Button5 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetLookUpEdit29 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCommandButton8 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetTextEdit45 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLabel8 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetTabPage4 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetButton4 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label18 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp22 = New DevExpress.XtraEditors.LookUpEdit()
         Me.Button6 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label19 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.Button7 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetLookUp1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSimpleButton31 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label20 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.TextEdit14 = New DevExpress.XtraEditors.TextEdit()
-        Me.ToolbarButton11 = New DevExpress.XtraBars.BarButtonItem()
-        Me.TextEdit15 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUp4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit51 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetBarButton01 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetTextEdit54 = New DevExpress.XtraEditors.TextEdit()
         Me.Label21 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit16 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTotalEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label22 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit17 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox6 = New DevExpress.XtraEditors.TextEdit()
         Me.Label23 = New DevExpress.XtraEditors.LabelControl()
-        Me.Button8 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetSimpleButton34 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label24 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp5 = New DevExpress.XtraEditors.LookUpEdit()
         Me.TabPage4 = New DevExpress.XtraTab.XtraTabPage()
         Me.TabPage5 = New DevExpress.XtraTab.XtraTabPage()
         Me.Label25 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit18 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit19 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox9 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox2 = New DevExpress.XtraEditors.TextEdit()
         Me.Label26 = New DevExpress.XtraEditors.LabelControl()
         Me.Label27 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit20 = New DevExpress.XtraEditors.TextEdit()
-        Me.ToolbarButton12 = New DevExpress.XtraBars.BarButtonItem()
-        Me.GroupBox1 = New DevExpress.XtraEditors.GroupControl()
+        Me.GetTextBox10 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetBarButton05 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetGroup2 = New DevExpress.XtraEditors.GroupControl()
         Me.ToolbarSubItem1 = New DevExpress.XtraBars.BarSubItem()
-        Me.ToolbarButton13 = New DevExpress.XtraBars.BarButtonItem()
-        Me.ToolbarButton14 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetCommandButton20 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetSubMenu1 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton15 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton16 = New DevExpress.XtraBars.BarButtonItem()
-        Me.LookUpEdit8 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp6 = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label28 = New DevExpress.XtraEditors.LabelControl()
         Me.ToolbarButton17 = New DevExpress.XtraBars.BarButtonItem()
         Me.TabPage6 = New DevExpress.XtraTab.XtraTabPage()
-        Me.GroupBox2 = New DevExpress.XtraEditors.GroupControl()
-        Me.Panel1 = New DevExpress.XtraEditors.PanelControl()
-        Me.Button9 = New DevExpress.XtraEditors.SimpleButton()
-        Me.Button10 = New DevExpress.XtraEditors.SimpleButton()
-        Me.Button11 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetGroup1 = New DevExpress.XtraEditors.GroupControl()
+        Me.GetTotalsPanel = New DevExpress.XtraEditors.PanelControl()
+        Me.GetButton5 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetButton32 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetActionButton5 = New DevExpress.XtraEditors.SimpleButton()
         Me.Grid1 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetMainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.TabPage7 = New DevExpress.XtraTab.XtraTabPage()
-        Me.GroupBox3 = New DevExpress.XtraEditors.GroupControl()
+        Me.GetFeatureGroup = New DevExpress.XtraEditors.GroupControl()
         Me.Panel2 = New DevExpress.XtraEditors.PanelControl()
-        Me.Button12 = New DevExpress.XtraEditors.SimpleButton()
-        Me.Button13 = New DevExpress.XtraEditors.SimpleButton()
-        Me.Button14 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetButton42 = New DevExpress.XtraEditors.SimpleButton()
         Me.Grid2 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.LookUpEdit9 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetEntryView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetStatusLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label29 = New DevExpress.XtraEditors.LabelControl()
         Me.GroupBox4 = New DevExpress.XtraEditors.GroupControl()
         Me.Label30 = New DevExpress.XtraEditors.LabelControl()
         Me.Label31 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit21 = New DevExpress.XtraEditors.TextEdit()
-        Me.Button15 = New DevExpress.XtraEditors.SimpleButton()
-        Me.LookUpEdit10 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextBox8 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetActionButton4 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetLookUp3 = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label32 = New DevExpress.XtraEditors.LabelControl()
-        Me.Button16 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetExtraButton1 = New DevExpress.XtraEditors.SimpleButton()
         Me.ErrorProvider1 = New DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider()
-        Me.PictureEdit1 = New DevExpress.XtraEditors.PictureEdit()
-        Me.TextEdit22 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit23 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLogoPicture = New DevExpress.XtraEditors.PictureEdit()
+        Me.GetTextBox7 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit27 = New DevExpress.XtraEditors.TextEdit()
         Me.Label33 = New DevExpress.XtraEditors.LabelControl()
         Me.Label34 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit24 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit25 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFieldEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFieldEdit5 = New DevExpress.XtraEditors.TextEdit()
         Me.Label35 = New DevExpress.XtraEditors.LabelControl()
         Me.Label36 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit26 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPhoneEdit5 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit27 = New DevExpress.XtraEditors.TextEdit()
         Me.Label37 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit28 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFieldEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.Label38 = New DevExpress.XtraEditors.LabelControl()
         Me.ExportItem2 = New DevExpress.XtraBars.BarButtonItem()
         Me.RowMenu = New System.Windows.Forms.ContextMenuStrip()
@@ -211,35 +211,35 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.DeleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.PrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Button17 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetExtraButton2 = New DevExpress.XtraEditors.SimpleButton()
         Me.Button18 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label39 = New DevExpress.XtraEditors.LabelControl()
-        Me.FilterBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFieldEdit3 = New DevExpress.XtraEditors.TextEdit()
         Me.ActionsMenu = New DevExpress.XtraBars.BarSubItem()
         Me.PrintItem2 = New DevExpress.XtraBars.BarButtonItem()
         Me.ViewMenu = New DevExpress.XtraBars.BarSubItem()
-        Me.ViewLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.SortBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetViewLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetFieldEdit4 = New DevExpress.XtraEditors.TextEdit()
         Me.Label41 = New DevExpress.XtraEditors.LabelControl()
-        Me.SortLookup = New DevExpress.XtraEditors.LookUpEdit()
-        Me.PageBox = New DevExpress.XtraEditors.TextEdit()
-        Me.PageLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit32 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSortLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFieldEdit6 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPageLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetFieldEdit7 = New DevExpress.XtraEditors.TextEdit()
         Me.HelpButton1 = New DevExpress.XtraEditors.SimpleButton()
         Me.headerLabel = New DevExpress.XtraEditors.LabelControl()
         Me.infoLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.customerLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.activeCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetLookUp7 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetOptionCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.saveItem = New DevExpress.XtraBars.BarButtonItem()
         Me.newItem = New DevExpress.XtraBars.BarButtonItem()
         Me.refreshItem = New DevExpress.XtraBars.BarButtonItem()
         Me.totalLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.categoryLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
         Me.menuItem = New DevExpress.XtraBars.BarSubItem()
         Me.printItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.enabledCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetEnabledCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.noteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.regionLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetRegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.okButton = New DevExpress.XtraEditors.SimpleButton()
         Me.cancelButton2 = New DevExpress.XtraEditors.SimpleButton()
         Me.exportItem = New DevExpress.XtraBars.BarButtonItem()
@@ -249,14 +249,14 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.gpxValoresBindignMetodo = New DevExpress.XtraEditors.GroupControl()
         Me.Button20 = New DevExpress.XtraEditors.SimpleButton()
         Me.btnEditaBindignMetodo = New DevExpress.XtraEditors.SimpleButton()
-        Me.DateEdit2 = New DevExpress.XtraEditors.DateEdit()
-        Me.DateEdit3 = New DevExpress.XtraEditors.DateEdit()
-        Me.TextEdit33 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetDate01 = New DevExpress.XtraEditors.DateEdit()
+        Me.GetDate1 = New DevExpress.XtraEditors.DateEdit()
+        Me.GetFieldEdit8 = New DevExpress.XtraEditors.TextEdit()
         Me.Label44 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit34 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFieldEdit9 = New DevExpress.XtraEditors.TextEdit()
         Me.Label45 = New DevExpress.XtraEditors.LabelControl()
         Me.PictureEdit2 = New DevExpress.XtraEditors.PictureEdit()
-        Me.CheckEdit1 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckBox2 = New DevExpress.XtraEditors.CheckEdit()
         Me.ToolbarButton20 = New DevExpress.XtraBars.BarButtonItem()
         Me.Button22 = New DevExpress.XtraEditors.SimpleButton()
         Me.ToolbarSubItem4 = New DevExpress.XtraBars.BarSubItem()
@@ -268,13 +268,13 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.Button23 = New DevExpress.XtraEditors.SimpleButton()
         Me.ToolbarButton23 = New DevExpress.XtraBars.BarButtonItem()
         Me.Button24 = New DevExpress.XtraEditors.SimpleButton()
-        Me.TextEdit35 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit32 = New DevExpress.XtraEditors.TextEdit()
         Me.Label47 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit36 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetEmailEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label48 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit37 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox5 = New DevExpress.XtraEditors.TextEdit()
         Me.Label49 = New DevExpress.XtraEditors.LabelControl()
-        Me.CheckEdit2 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetActiveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.ToolbarButton24 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton25 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton26 = New DevExpress.XtraBars.BarButtonItem()
@@ -288,14 +288,14 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.ContextMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button31 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label50 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit38 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextBox32 = New DevExpress.XtraEditors.TextEdit()
         Me.ToolbarSubItem6 = New DevExpress.XtraBars.BarSubItem()
         Me.ToolbarButton28 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton29 = New DevExpress.XtraBars.BarButtonItem()
         Me.Button32 = New DevExpress.XtraEditors.SimpleButton()
-        Me.TextEdit39 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNoteEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label51 = New DevExpress.XtraEditors.LabelControl()
-        Me.ComboBox1 = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.GetComboBox6 = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.GetCheckBox1 = New CheckEdit()
         Me.GetText4 = New TextEdit()
         Me.GetTextEdit23 = New TextEdit()
@@ -333,26 +333,26 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.GetCommandButton4 = New BarButtonItem()
         Me.CommandButton5 = New BarButtonItem()
         Me.GetCommandButton6 = New BarButtonItem()
-        Me.ComboBox2 = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.GetComboBox2 = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.Button33 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label52 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit40 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit41 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPhoneEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPhoneEdit2 = New DevExpress.XtraEditors.TextEdit()
         Me.Label53 = New DevExpress.XtraEditors.LabelControl()
         Me.ToolbarButton30 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton31 = New DevExpress.XtraBars.BarButtonItem()
         Me.Button34 = New DevExpress.XtraEditors.SimpleButton()
         Me.GroupControl4 = New DevExpress.XtraEditors.GroupControl()
         Me.Button35 = New DevExpress.XtraEditors.SimpleButton()
-        Me.LookUpEdit12 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTypeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label54 = New DevExpress.XtraEditors.LabelControl()
         Me.Label55 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit42 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetPhoneEdit3 = New DevExpress.XtraEditors.TextEdit()
         Me.Label56 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit13 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCustomerLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label57 = New DevExpress.XtraEditors.LabelControl()
-        Me.CheckEdit3 = New DevExpress.XtraEditors.CheckEdit()
-        Me.CheckEdit4 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheck01 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheck02 = New DevExpress.XtraEditors.CheckEdit()
         Me.ToolbarSubItem7 = New DevExpress.XtraBars.BarSubItem()
         Me.ToolbarButton32 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton33 = New DevExpress.XtraBars.BarButtonItem()
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.TextEdit44 = New DevExpress.XtraEditors.TextEdit()
         Me.Button39 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label62 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit14 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetVatLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label63 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit45 = New DevExpress.XtraEditors.TextEdit()
         Me.Button40 = New DevExpress.XtraEditors.SimpleButton()
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.GroupBox8 = New DevExpress.XtraEditors.GroupControl()
         Me.Button43 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label69 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit18 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetDeliveryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Button44 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label70 = New DevExpress.XtraEditors.LabelControl()
         Me.LookUpEdit19 = New DevExpress.XtraEditors.LookUpEdit()
@@ -536,7 +536,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.ToolbarManager.DockControls.Add(Me.ToolbarDockBottom)
         Me.ToolbarManager.DockControls.Add(Me.ToolbarDockLeft)
         Me.ToolbarManager.DockControls.Add(Me.ToolbarDockRight)
-        Me.ToolbarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ToolbarButton10, Me.ToolbarButton11, Me.ToolbarButton12, Me.ToolbarSubItem1, Me.ToolbarButton13, Me.ToolbarButton14, _
+        Me.ToolbarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.GetCommandButton8, Me.GetBarButton01, Me.GetBarButton05, Me.ToolbarSubItem1, Me.GetCommandButton20, Me.GetSubMenu1, _
             Me.ToolbarButton15, Me.ToolbarButton16, Me.ToolbarButton17, Me.ExportItem2, Me.ActionsMenu, Me.PrintItem2, _
             Me.ViewMenu, Me.saveItem, Me.newItem, Me.refreshItem, Me.menuItem, Me.printItem, _
             Me.exportItem, Me.importItem, Me.ToolbarButton20, Me.ToolbarSubItem4, Me.ToolbarButton21, Me.ToolbarButton22, _
@@ -555,7 +555,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             Me.ToolbarSubItem2, Me.ToolbarButton19, Me.ToolbarSubItem3, Me.ToolbarButton57, Me.ToolbarButton58, Me.ToolbarButton59, _
             Me.ToolbarSubItem11, Me.ToolbarButton60, Me.ToolbarButton61, Me.ToolbarButton62})
         Me.ToolbarManager.Form = Me
-        Me.GetToolBar7.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton10), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton11), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton12), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarSubItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton13), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton14), _
+        Me.GetToolBar7.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.GetCommandButton8), New DevExpress.XtraBars.LinkPersistInfo(Me.GetBarButton01), New DevExpress.XtraBars.LinkPersistInfo(Me.GetBarButton05), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarSubItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.GetCommandButton20), New DevExpress.XtraBars.LinkPersistInfo(Me.GetSubMenu1), _
             New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton15), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton16), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton17), New DevExpress.XtraBars.LinkPersistInfo(Me.ExportItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.ActionsMenu), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintItem2), _
             New DevExpress.XtraBars.LinkPersistInfo(Me.ViewMenu), New DevExpress.XtraBars.LinkPersistInfo(Me.saveItem), New DevExpress.XtraBars.LinkPersistInfo(Me.newItem), New DevExpress.XtraBars.LinkPersistInfo(Me.refreshItem), New DevExpress.XtraBars.LinkPersistInfo(Me.menuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.printItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me.exportItem), New DevExpress.XtraBars.LinkPersistInfo(Me.importItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton20), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarSubItem4), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton21), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarButton22), _
@@ -581,108 +581,108 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.ToolbarDockLeft.Manager = Me.ToolbarManager
         Me.ToolbarDockRight.Dock = System.Windows.Forms.DockStyle.Right
         Me.ToolbarDockRight.Manager = Me.ToolbarManager
-        Me.GetTabControl39.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.GetTabPage2})
+        Me.GetTabControl39.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GetTabPage4, Me.TabPage4, Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.GetTabPage2})
         Me.TabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabPage1, Me.TabPage2})
-        Me.Grid1.MainView = Me.GridView1
-        Me.GridView1.GridControl = Me.Grid1
-        Me.Grid2.MainView = Me.GridView2
-        Me.GridView2.GridControl = Me.Grid2
+        Me.Grid1.MainView = Me.GetMainGridView
+        Me.GetMainGridView.GridControl = Me.Grid1
+        Me.Grid2.MainView = Me.GetEntryView
+        Me.GetEntryView.GridControl = Me.Grid2
         Me.GetDetailGrid.MainView = Me.MainGridView
         Me.MainGridView.GridControl = Me.GetDetailGrid
         Me.GetDetailGrid.MainView = Me.GetDetailGridView
         Me.GetDetailGridView.GridControl = Me.GetDetailGrid
         Me.RowMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.EditMenuItem, Me.DeleteMenuItem, Me.MenuSeparator, Me.PrintMenuItem, Me.ContextMenuItem5})
         Me.ContextMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContextMenuItem1, Me.ContextMenuItem2, Me.ContextMenuItem3, Me.ContextMenuSeparator1, Me.ContextMenuItem4})
-        Me.LookUpEdit2.Name = "LookUpEdit2"
-        Me.DateEdit1.Name = "DateEdit1"
-        Me.Label16.Name = "Label16"
+        Me.GetLookUp12.Name = "LookUpEdit2"
+        Me.GetDate02.Name = "DateEdit1"
+        Me.GetSortLabel.Name = "Label16"
         Me.TextEdit12.Name = "TextEdit12"
-        Me.LookUpEdit3.Name = "LookUpEdit3"
-        Me.TextEdit13.Name = "TextEdit13"
-        Me.Label17.Name = "Label17"
-        Me.Button5.Name = "Button5"
+        Me.GetLookUpEdit29.Name = "LookUpEdit3"
+        Me.GetTextEdit45.Name = "TextEdit13"
+        Me.GetLabel8.Name = "Label17"
+        Me.GetButton4.Name = "Button5"
         Me.Label18.Name = "Label18"
-        Me.LookUpEdit4.Name = "LookUpEdit4"
+        Me.GetLookUp22.Name = "LookUpEdit4"
         Me.Button6.Name = "Button6"
         Me.Label19.Name = "Label19"
-        Me.LookUpEdit5.Name = "LookUpEdit5"
-        Me.Button7.Name = "Button7"
+        Me.GetLookUp1.Name = "LookUpEdit5"
+        Me.GetSimpleButton31.Name = "Button7"
         Me.Label20.Name = "Label20"
-        Me.LookUpEdit6.Name = "LookUpEdit6"
-        Me.TextEdit14.Name = "TextEdit14"
-        Me.TextEdit15.Name = "TextEdit15"
+        Me.GetLookUp4.Name = "LookUpEdit6"
+        Me.GetTextEdit51.Name = "TextEdit14"
+        Me.GetTextEdit54.Name = "TextEdit15"
         Me.Label21.Name = "Label21"
-        Me.TextEdit16.Name = "TextEdit16"
+        Me.GetTotalEdit.Name = "TextEdit16"
         Me.Label22.Name = "Label22"
-        Me.TextEdit17.Name = "TextEdit17"
+        Me.GetTextBox6.Name = "TextEdit17"
         Me.Label23.Name = "Label23"
-        Me.Button8.Name = "Button8"
+        Me.GetSimpleButton34.Name = "Button8"
         Me.Label24.Name = "Label24"
-        Me.LookUpEdit7.Name = "LookUpEdit7"
+        Me.GetLookUp5.Name = "LookUpEdit7"
         Me.Label25.Name = "Label25"
-        Me.TextEdit18.Name = "TextEdit18"
-        Me.TextEdit19.Name = "TextEdit19"
+        Me.GetTextBox9.Name = "TextEdit18"
+        Me.GetTextBox2.Name = "TextEdit19"
         Me.Label26.Name = "Label26"
         Me.Label27.Name = "Label27"
-        Me.TextEdit20.Name = "TextEdit20"
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.LookUpEdit8.Name = "LookUpEdit8"
+        Me.GetTextBox10.Name = "TextEdit20"
+        Me.GetGroup2.Name = "GroupBox1"
+        Me.GetLookUp6.Name = "LookUpEdit8"
         Me.Label28.Name = "Label28"
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.Panel1.Name = "Panel1"
-        Me.Button9.Name = "Button9"
-        Me.Button10.Name = "Button10"
-        Me.Button11.Name = "Button11"
-        Me.GroupBox3.Name = "GroupBox3"
+        Me.GetGroup1.Name = "GroupBox2"
+        Me.GetTotalsPanel.Name = "Panel1"
+        Me.GetButton5.Name = "Button9"
+        Me.GetButton32.Name = "Button10"
+        Me.GetActionButton5.Name = "Button11"
+        Me.GetFeatureGroup.Name = "GroupBox3"
         Me.Panel2.Name = "Panel2"
-        Me.Button12.Name = "Button12"
-        Me.Button13.Name = "Button13"
-        Me.Button14.Name = "Button14"
-        Me.LookUpEdit9.Name = "LookUpEdit9"
+        Me.GetButton2.Name = "Button12"
+        Me.GetButton3.Name = "Button13"
+        Me.GetButton42.Name = "Button14"
+        Me.GetStatusLookup.Name = "LookUpEdit9"
         Me.Label29.Name = "Label29"
         Me.GroupBox4.Name = "GroupBox4"
         Me.Label30.Name = "Label30"
         Me.Label31.Name = "Label31"
-        Me.TextEdit21.Name = "TextEdit21"
-        Me.Button15.Name = "Button15"
-        Me.LookUpEdit10.Name = "LookUpEdit10"
+        Me.GetTextBox8.Name = "TextEdit21"
+        Me.GetActionButton4.Name = "Button15"
+        Me.GetLookUp3.Name = "LookUpEdit10"
         Me.Label32.Name = "Label32"
-        Me.Button16.Name = "Button16"
-        Me.PictureEdit1.Name = "PictureEdit1"
-        Me.TextEdit22.Name = "TextEdit22"
-        Me.TextEdit23.Name = "TextEdit23"
+        Me.GetExtraButton1.Name = "Button16"
+        Me.GetLogoPicture.Name = "PictureEdit1"
+        Me.GetTextBox7.Name = "TextEdit22"
+        Me.GetTextEdit27.Name = "TextEdit23"
         Me.Label33.Name = "Label33"
         Me.Label34.Name = "Label34"
-        Me.TextEdit24.Name = "TextEdit24"
-        Me.TextEdit25.Name = "TextEdit25"
+        Me.GetFieldEdit2.Name = "TextEdit24"
+        Me.GetFieldEdit5.Name = "TextEdit25"
         Me.Label35.Name = "Label35"
         Me.Label36.Name = "Label36"
-        Me.TextEdit26.Name = "TextEdit26"
+        Me.GetPhoneEdit5.Name = "TextEdit26"
         Me.TextEdit27.Name = "TextEdit27"
         Me.Label37.Name = "Label37"
-        Me.TextEdit28.Name = "TextEdit28"
+        Me.GetFieldEdit1.Name = "TextEdit28"
         Me.Label38.Name = "Label38"
-        Me.Button17.Name = "Button17"
+        Me.GetExtraButton2.Name = "Button17"
         Me.Button18.Name = "Button18"
         Me.Label39.Name = "Label39"
-        Me.FilterBox.Name = "FilterBox"
-        Me.ViewLabel.Name = "ViewLabel"
-        Me.SortBox.Name = "SortBox"
+        Me.GetFieldEdit3.Name = "FilterBox"
+        Me.GetViewLabel.Name = "ViewLabel"
+        Me.GetFieldEdit4.Name = "SortBox"
         Me.Label41.Name = "Label41"
-        Me.SortLookup.Name = "SortLookup"
-        Me.PageBox.Name = "PageBox"
-        Me.PageLabel.Name = "PageLabel"
-        Me.TextEdit32.Name = "TextEdit32"
+        Me.GetSortLookup.Name = "SortLookup"
+        Me.GetFieldEdit6.Name = "PageBox"
+        Me.GetPageLabel.Name = "PageLabel"
+        Me.GetFieldEdit7.Name = "TextEdit32"
         Me.HelpButton1.Name = "HelpButton1"
         Me.headerLabel.Name = "headerLabel"
         Me.infoLabel.Name = "infoLabel"
-        Me.customerLookUp.Name = "customerLookUp"
-        Me.activeCheck.Name = "activeCheck"
+        Me.GetLookUp7.Name = "customerLookUp"
+        Me.GetOptionCheck.Name = "activeCheck"
         Me.totalLabel.Name = "totalLabel"
-        Me.categoryLookUp2.Name = "categoryLookUp2"
-        Me.enabledCheck.Name = "enabledCheck"
+        Me.GetLookUp2.Name = "categoryLookUp2"
+        Me.GetEnabledCheck.Name = "enabledCheck"
         Me.noteLabel.Name = "noteLabel"
-        Me.regionLookUp.Name = "regionLookUp"
+        Me.GetRegionLookUp.Name = "regionLookUp"
         Me.okButton.Name = "okButton"
         Me.cancelButton2.Name = "cancelButton2"
         Me.btnAgregaBindignMetodo.Name = "btnAgregaBindignMetodo"
@@ -690,25 +690,25 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.gpxValoresBindignMetodo.Name = "gpxValoresBindignMetodo"
         Me.Button20.Name = "Button20"
         Me.btnEditaBindignMetodo.Name = "btnEditaBindignMetodo"
-        Me.DateEdit2.Name = "DateEdit2"
-        Me.DateEdit3.Name = "DateEdit3"
-        Me.TextEdit33.Name = "TextEdit33"
+        Me.GetDate01.Name = "DateEdit2"
+        Me.GetDate1.Name = "DateEdit3"
+        Me.GetFieldEdit8.Name = "TextEdit33"
         Me.Label44.Name = "Label44"
-        Me.TextEdit34.Name = "TextEdit34"
+        Me.GetFieldEdit9.Name = "TextEdit34"
         Me.Label45.Name = "Label45"
         Me.PictureEdit2.Name = "PictureEdit2"
-        Me.CheckEdit1.Name = "CheckEdit1"
+        Me.GetCheckBox2.Name = "CheckEdit1"
         Me.Button22.Name = "Button22"
         Me.Label46.Name = "Label46"
         Me.Button23.Name = "Button23"
         Me.Button24.Name = "Button24"
-        Me.TextEdit35.Name = "TextEdit35"
+        Me.GetTextEdit32.Name = "TextEdit35"
         Me.Label47.Name = "Label47"
-        Me.TextEdit36.Name = "TextEdit36"
+        Me.GetEmailEdit.Name = "TextEdit36"
         Me.Label48.Name = "Label48"
-        Me.TextEdit37.Name = "TextEdit37"
+        Me.GetTextBox5.Name = "TextEdit37"
         Me.Label49.Name = "Label49"
-        Me.CheckEdit2.Name = "CheckEdit2"
+        Me.GetActiveCheck.Name = "CheckEdit2"
         Me.Button25.Name = "Button25"
         Me.Button26.Name = "Button26"
         Me.Button27.Name = "Button27"
@@ -717,11 +717,11 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.Button30.Name = "Button30"
         Me.Button31.Name = "Button31"
         Me.Label50.Name = "Label50"
-        Me.TextEdit38.Name = "TextEdit38"
+        Me.GetTextBox32.Name = "TextEdit38"
         Me.Button32.Name = "Button32"
-        Me.TextEdit39.Name = "TextEdit39"
+        Me.GetNoteEdit.Name = "TextEdit39"
         Me.Label51.Name = "Label51"
-        Me.ComboBox1.Name = "ComboBox1"
+        Me.GetComboBox6.Name = "ComboBox1"
         Me.GetCheckBox1.Name = "GetCheckBox1"
         Me.GetText4.Name = "GetText4"
         Me.GetTextEdit23.Name = "GetTextEdit23"
@@ -735,24 +735,24 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.GetFilterComboBox.Name = "GetFilterComboBox"
         Me.GetComboBox01.Name = "GetComboBox01"
         Me.GetTotalBox.Name = "GetTotalBox"
-        Me.ComboBox2.Name = "ComboBox2"
+        Me.GetComboBox2.Name = "ComboBox2"
         Me.Button33.Name = "Button33"
         Me.Label52.Name = "Label52"
-        Me.TextEdit40.Name = "TextEdit40"
-        Me.TextEdit41.Name = "TextEdit41"
+        Me.GetPhoneEdit1.Name = "TextEdit40"
+        Me.GetPhoneEdit2.Name = "TextEdit41"
         Me.Label53.Name = "Label53"
         Me.Button34.Name = "Button34"
         Me.GroupControl4.Name = "GroupControl4"
         Me.Button35.Name = "Button35"
-        Me.LookUpEdit12.Name = "LookUpEdit12"
+        Me.GetTypeLookUp.Name = "LookUpEdit12"
         Me.Label54.Name = "Label54"
         Me.Label55.Name = "Label55"
-        Me.TextEdit42.Name = "TextEdit42"
+        Me.GetPhoneEdit3.Name = "TextEdit42"
         Me.Label56.Name = "Label56"
-        Me.LookUpEdit13.Name = "LookUpEdit13"
+        Me.GetCustomerLookUp.Name = "LookUpEdit13"
         Me.Label57.Name = "Label57"
-        Me.CheckEdit3.Name = "CheckEdit3"
-        Me.CheckEdit4.Name = "CheckEdit4"
+        Me.GetCheck01.Name = "CheckEdit3"
+        Me.GetCheck02.Name = "CheckEdit4"
         Me.Button36.Name = "Button36"
         Me.Button37.Name = "Button37"
         Me.CheckEdit5.Name = "CheckEdit5"
@@ -766,7 +766,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.TextEdit44.Name = "TextEdit44"
         Me.Button39.Name = "Button39"
         Me.Label62.Name = "Label62"
-        Me.LookUpEdit14.Name = "LookUpEdit14"
+        Me.GetVatLookUp.Name = "LookUpEdit14"
         Me.Label63.Name = "Label63"
         Me.TextEdit45.Name = "TextEdit45"
         Me.Button40.Name = "Button40"
@@ -785,7 +785,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Me.GroupBox8.Name = "GroupBox8"
         Me.Button43.Name = "Button43"
         Me.Label69.Name = "Label69"
-        Me.LookUpEdit18.Name = "LookUpEdit18"
+        Me.GetDeliveryLookUp.Name = "LookUpEdit18"
         Me.Button44.Name = "Button44"
         Me.Label70.Name = "Label70"
         Me.LookUpEdit19.Name = "LookUpEdit19"
@@ -868,39 +868,39 @@ Partial Public NotInheritable Class EntryEditorForm2
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.LookUpEdit2, Me.DateEdit1, Me.Label16, Me.TextEdit12, Me.LookUpEdit3, Me.TextEdit13, _
-            Me.Label17, Me.Button5, Me.Label18, Me.LookUpEdit4, Me.Button6, Me.Label19, _
-            Me.LookUpEdit5, Me.Button7, Me.Label20, Me.LookUpEdit6, Me.TextEdit14, Me.TextEdit15, _
-            Me.Label21, Me.TextEdit16, Me.Label22, Me.TextEdit17, Me.Label23, Me.Button8, _
-            Me.Label24, Me.LookUpEdit7, Me.Label25, Me.TextEdit18, Me.TextEdit19, Me.Label26, _
-            Me.Label27, Me.TextEdit20, Me.GroupBox1, Me.LookUpEdit8, Me.Label28, Me.GroupBox2, _
-            Me.Panel1, Me.Button9, Me.Button10, Me.Button11, Me.GroupBox3, Me.Panel2, _
-            Me.Button12, Me.Button13, Me.Button14, Me.LookUpEdit9, Me.Label29, Me.GroupBox4, _
-            Me.Label30, Me.Label31, Me.TextEdit21, Me.Button15, Me.LookUpEdit10, Me.Label32, _
-            Me.Button16, Me.PictureEdit1, Me.TextEdit22, Me.TextEdit23, Me.Label33, Me.Label34, _
-            Me.TextEdit24, Me.TextEdit25, Me.Label35, Me.Label36, Me.TextEdit26, Me.TextEdit27, _
-            Me.Label37, Me.TextEdit28, Me.Label38, Me.Button17, Me.Button18, Me.Label39, _
-            Me.FilterBox, Me.ViewLabel, Me.SortBox, Me.Label41, Me.SortLookup, Me.PageBox, _
-            Me.PageLabel, Me.TextEdit32, Me.HelpButton1, Me.headerLabel, Me.infoLabel, Me.customerLookUp, _
-            Me.activeCheck, Me.totalLabel, Me.categoryLookUp2, Me.enabledCheck, Me.noteLabel, Me.regionLookUp, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetLookUp12, Me.GetDate02, Me.GetSortLabel, Me.TextEdit12, Me.GetLookUpEdit29, Me.GetTextEdit45, _
+            Me.GetLabel8, Me.GetButton4, Me.Label18, Me.GetLookUp22, Me.Button6, Me.Label19, _
+            Me.GetLookUp1, Me.GetSimpleButton31, Me.Label20, Me.GetLookUp4, Me.GetTextEdit51, Me.GetTextEdit54, _
+            Me.Label21, Me.GetTotalEdit, Me.Label22, Me.GetTextBox6, Me.Label23, Me.GetSimpleButton34, _
+            Me.Label24, Me.GetLookUp5, Me.Label25, Me.GetTextBox9, Me.GetTextBox2, Me.Label26, _
+            Me.Label27, Me.GetTextBox10, Me.GetGroup2, Me.GetLookUp6, Me.Label28, Me.GetGroup1, _
+            Me.GetTotalsPanel, Me.GetButton5, Me.GetButton32, Me.GetActionButton5, Me.GetFeatureGroup, Me.Panel2, _
+            Me.GetButton2, Me.GetButton3, Me.GetButton42, Me.GetStatusLookup, Me.Label29, Me.GroupBox4, _
+            Me.Label30, Me.Label31, Me.GetTextBox8, Me.GetActionButton4, Me.GetLookUp3, Me.Label32, _
+            Me.GetExtraButton1, Me.GetLogoPicture, Me.GetTextBox7, Me.GetTextEdit27, Me.Label33, Me.Label34, _
+            Me.GetFieldEdit2, Me.GetFieldEdit5, Me.Label35, Me.Label36, Me.GetPhoneEdit5, Me.TextEdit27, _
+            Me.Label37, Me.GetFieldEdit1, Me.Label38, Me.GetExtraButton2, Me.Button18, Me.Label39, _
+            Me.GetFieldEdit3, Me.GetViewLabel, Me.GetFieldEdit4, Me.Label41, Me.GetSortLookup, Me.GetFieldEdit6, _
+            Me.GetPageLabel, Me.GetFieldEdit7, Me.HelpButton1, Me.headerLabel, Me.infoLabel, Me.GetLookUp7, _
+            Me.GetOptionCheck, Me.totalLabel, Me.GetLookUp2, Me.GetEnabledCheck, Me.noteLabel, Me.GetRegionLookUp, _
             Me.okButton, Me.cancelButton2, Me.btnAgregaBindignMetodo, Me.Label43, Me.gpxValoresBindignMetodo, Me.Button20, _
-            Me.btnEditaBindignMetodo, Me.DateEdit2, Me.DateEdit3, Me.TextEdit33, Me.Label44, Me.TextEdit34, _
-            Me.Label45, Me.PictureEdit2, Me.CheckEdit1, Me.Button22, Me.Label46, Me.Button23, _
-            Me.Button24, Me.TextEdit35, Me.Label47, Me.TextEdit36, Me.Label48, Me.TextEdit37, _
-            Me.Label49, Me.CheckEdit2, Me.Button25, Me.Button26, Me.Button27, Me.Button28, _
-            Me.Button29, Me.Button30, Me.Button31, Me.Label50, Me.TextEdit38, Me.Button32, _
-            Me.TextEdit39, Me.Label51, Me.ComboBox1, Me.GetCheckBox1, Me.GetText4, Me.GetTextEdit23, _
+            Me.btnEditaBindignMetodo, Me.GetDate01, Me.GetDate1, Me.GetFieldEdit8, Me.Label44, Me.GetFieldEdit9, _
+            Me.Label45, Me.PictureEdit2, Me.GetCheckBox2, Me.Button22, Me.Label46, Me.Button23, _
+            Me.Button24, Me.GetTextEdit32, Me.Label47, Me.GetEmailEdit, Me.Label48, Me.GetTextBox5, _
+            Me.Label49, Me.GetActiveCheck, Me.Button25, Me.Button26, Me.Button27, Me.Button28, _
+            Me.Button29, Me.Button30, Me.Button31, Me.Label50, Me.GetTextBox32, Me.Button32, _
+            Me.GetNoteEdit, Me.Label51, Me.GetComboBox6, Me.GetCheckBox1, Me.GetText4, Me.GetTextEdit23, _
             Me.GetCategoryLookup, Me.NameEdit, Me.DepartmentEdit, Me.GetSearchBox, Me.GetText5, Me.GetTextBox1, _
-            Me.GetText07, Me.GetFilterComboBox, Me.GetComboBox01, Me.GetTotalBox, Me.ComboBox2, Me.Button33, _
-            Me.Label52, Me.TextEdit40, Me.TextEdit41, Me.Label53, Me.Button34, Me.GroupControl4, _
-            Me.Button35, Me.LookUpEdit12, Me.Label54, Me.Label55, Me.TextEdit42, Me.Label56, _
-            Me.LookUpEdit13, Me.Label57, Me.CheckEdit3, Me.CheckEdit4, Me.Button36, Me.Button37, _
+            Me.GetText07, Me.GetFilterComboBox, Me.GetComboBox01, Me.GetTotalBox, Me.GetComboBox2, Me.Button33, _
+            Me.Label52, Me.GetPhoneEdit1, Me.GetPhoneEdit2, Me.Label53, Me.Button34, Me.GroupControl4, _
+            Me.Button35, Me.GetTypeLookUp, Me.Label54, Me.Label55, Me.GetPhoneEdit3, Me.Label56, _
+            Me.GetCustomerLookUp, Me.Label57, Me.GetCheck01, Me.GetCheck02, Me.Button36, Me.Button37, _
             Me.CheckEdit5, Me.Label58, Me.Label59, Me.Label60, Me.TextEdit43, Me.Button38, _
-            Me.GroupBox7, Me.Label61, Me.TextEdit44, Me.Button39, Me.Label62, Me.LookUpEdit14, _
+            Me.GroupBox7, Me.Label61, Me.TextEdit44, Me.Button39, Me.Label62, Me.GetVatLookUp, _
             Me.Label63, Me.TextEdit45, Me.Button40, Me.Label64, Me.LookUpEdit15, Me.Label65, _
             Me.TextEdit46, Me.Button41, Me.Label66, Me.LookUpEdit16, Me.Label67, Me.TextEdit47, _
             Me.Button42, Me.Label68, Me.LookUpEdit17, Me.GroupBox8, Me.Button43, Me.Label69, _
-            Me.LookUpEdit18, Me.Button44, Me.Label70, Me.LookUpEdit19, Me.Label71, Me.TextEdit48, _
+            Me.GetDeliveryLookUp, Me.Button44, Me.Label70, Me.LookUpEdit19, Me.Label71, Me.TextEdit48, _
             Me.Button45, Me.Button46, Me.Button47, Me.Button48, Me.Label72, Me.TextEdit49, _
             Me.Label73, Me.TextEdit50, Me.Label74, Me.TextEdit51, Me.Button49, Me.Button50, _
             Me.Button51, Me.TextEdit52, Me.TextEdit1, Me.Label1, Me.TextEdit2, Me.Label2, _

@@ -2,39 +2,39 @@ Partial Class EntryEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents Grid1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetMainGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents TabPage7 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GroupBox3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetFeatureGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Panel2 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents Button12 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Button13 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents Button14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetButton42 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Grid2 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents LookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetEntryView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetStatusLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GroupBox4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents Button15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTextBox8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetActionButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLookUp3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label32 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Button16 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetExtraButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ErrorProvider1 As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
-    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents TextEdit22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetLogoPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents GetTextBox7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit27 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label33 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit24 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit25 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFieldEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFieldEdit5 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label35 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label36 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPhoneEdit5 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEdit27 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label37 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit28 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFieldEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label38 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ExportItem2 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RowMenu As System.Windows.Forms.ContextMenuStrip
@@ -43,19 +43,19 @@ Partial Class EntryEditorForm2
     Friend WithEvents DeleteMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Button17 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetExtraButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button18 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FilterBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFieldEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ActionsMenu As DevExpress.XtraBars.BarSubItem
     Friend WithEvents PrintItem2 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ViewMenu As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ViewLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SortBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetViewLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetFieldEdit4 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label41 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SortLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents PageBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents PageLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit32 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSortLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetFieldEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPageLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetFieldEdit7 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents HelpButton1 As DevExpress.XtraEditors.SimpleButton
 End Class

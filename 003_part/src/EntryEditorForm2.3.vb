@@ -9,18 +9,18 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Friend WithEvents headerLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents infoLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents customerLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents activeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetLookUp7 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetOptionCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents saveItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents newItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents refreshItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents totalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents categoryLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents menuItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents printItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents enabledCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetEnabledCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents noteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents regionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetRegionLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents okButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cancelButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents exportItem As DevExpress.XtraBars.BarButtonItem

@@ -6,14 +6,14 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents gpxValoresBindignMetodo As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Button20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnEditaBindignMetodo As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents DateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents DateEdit3 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents TextEdit33 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetDate01 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetDate1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetFieldEdit8 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label44 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit34 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFieldEdit9 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label45 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckBox2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ToolbarButton20 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button22 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ToolbarSubItem4 As DevExpress.XtraBars.BarSubItem
@@ -25,13 +25,13 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents Button23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ToolbarButton23 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button24 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit35 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit32 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label47 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit36 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetEmailEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label48 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit37 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox5 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label49 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CheckEdit2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetActiveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ToolbarButton24 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton25 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton26 As DevExpress.XtraBars.BarButtonItem
@@ -45,12 +45,12 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents ContextMenuItem5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button31 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label50 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit38 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextBox32 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ToolbarSubItem6 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents ToolbarButton28 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton29 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button32 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit39 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNoteEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label51 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ComboBox1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetComboBox6 As DevExpress.XtraEditors.ComboBoxEdit
 End Class

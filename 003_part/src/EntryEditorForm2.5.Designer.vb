@@ -1,26 +1,26 @@
 Partial Public NotInheritable Class EntryEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents ComboBox2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetComboBox2 As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents Button33 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label52 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit40 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit41 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPhoneEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPhoneEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label53 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ToolbarButton30 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton31 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button34 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Button35 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LookUpEdit12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTypeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label54 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label55 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit42 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPhoneEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label56 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCustomerLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label57 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CheckEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheck01 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheck02 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ToolbarSubItem7 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents ToolbarButton32 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton33 As DevExpress.XtraBars.BarButtonItem

@@ -14,7 +14,7 @@ Partial Class EntryEditorForm2
     Friend WithEvents TextEdit44 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Button39 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label62 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetVatLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label63 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit45 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Button40 As DevExpress.XtraEditors.SimpleButton
@@ -33,7 +33,7 @@ Partial Class EntryEditorForm2
     Friend WithEvents GroupBox8 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Button43 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label69 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit18 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDeliveryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Button44 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label70 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LookUpEdit19 As DevExpress.XtraEditors.LookUpEdit

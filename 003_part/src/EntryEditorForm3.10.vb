@@ -115,7 +115,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Try
 
 
-            BranchNameEdit.EditValue = GroupTwoFirstEdit.EditValue + GetTextEdit09.EditValue + GetTextEdit05.EditValue + GetReferenceCodeTextBox.EditValue
+            BranchNameEdit.EditValue = _pageTextEdit.EditValue + GetTextEdit09.EditValue + GetTextEdit05.EditValue + GetReferenceCodeTextBox.EditValue
 
         Catch ex As Exception
             BranchNameEdit.EditValue = 0
@@ -250,11 +250,11 @@ Partial Public NotInheritable Class EntryEditorForm3
             sql += CallerVerifier.GetString2(-1143389044) & AppHelper.GetLookUpValueOrNull(GetCategoryLookUp, False) & CallerVerifier.GetString2(-1144101247)
             sql += CallerVerifier.GetString2(-1143389035) & AppHelper.GetLookUpQuoted(GetChannelLookUp, True)
             sql += CallerVerifier.GetString2(-1143389081) & AppHelper.GetLookUpQuoted(GetRegionLookUp, True)
-            sql += CallerVerifier.GetString2(-1143389066) & AppHelper.BuildTextLiteral(FirstGroupOptionEdit, True, False)
+            sql += CallerVerifier.GetString2(-1143389066) & AppHelper.BuildTextLiteral(_lineNoteTextEdit, True, False)
             sql += CallerVerifier.GetString2(-1143389116) & AppHelper.GetLookUpQuoted(GetUnitLookUp, True)
             sql += CallerVerifier.GetString2(-1143389138) & AppHelper.GetLookUpQuoted(GetOwnerLookUp, True)
             sql += CallerVerifier.GetString2(-1143389123) & AppHelper.GetValidatedText(GetNoteTextBox, True)
-            sql += CallerVerifier.GetString2(-1143389183) & AppHelper.GetValidatedText(GroupTwoFirstEdit, True)
+            sql += CallerVerifier.GetString2(-1143389183) & AppHelper.GetValidatedText(_pageTextEdit, True)
 
 
             sql += CallerVerifier.GetString2(-1143388693) & AppHelper.GetValidatedText(GetReferenceTextBox, True)

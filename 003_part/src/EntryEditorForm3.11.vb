@@ -453,10 +453,10 @@ Partial Public NotInheritable Class EntryEditorForm3
     Private Sub OnFilterTextChanged(sender As Object, e As EventArgs)
         Try
 
-            If InputTextBox01.Text.Length > 0 Then
+            If _summaryTextEditOne.Text.Length > 0 Then
                 ' The id to open is read from Tag, not Text. A Tag that does not convert to
                 ' Integer throws, and nothing opens.
-                FormLauncher.OpenGridEntityChild(Me, CInt(InputTextBox01.Tag), Nothing, String.Empty, Nothing, False, Nothing, Nothing)
+                FormLauncher.OpenGridEntityChild(Me, CInt(_summaryTextEditOne.Tag), Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
         Catch
         End Try
@@ -475,14 +475,14 @@ Partial Public NotInheritable Class EntryEditorForm3
 
         ' Defaults are filled only once the line's first field has text, so entering an empty line
         ' changes nothing.
-        If FirstPanelTextEdit.Text.Length > 0 Then
+        If _lineCodeTextEdit.Text.Length > 0 Then
             ' A setting that is missing or empty leaves the lookup as it is rather than clearing
             ' it.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143385703), String.Empty) <> String.Empty Then
-                UnitLookUp.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143385703))
+                GetUnitLookUp.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143385703))
             End If
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143385748), String.Empty) <> String.Empty Then
-                OwnerLookUp.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143385748))
+                GetOwnerLookUp.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143385748))
             End If
             ' The quantity is set to 1.0 on every entry, overwriting any value already typed in
             ' it.
@@ -618,8 +618,8 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             ' Clipboard.SetText throws on an empty string, so empty text is not copied and no
             ' notice is shown.
-            If InputTextBox02.Text.Length > 0 Then
-                System.Windows.Forms.Clipboard.SetText(InputTextBox02.Text)
+            If _summaryTextEditTwo.Text.Length > 0 Then
+                System.Windows.Forms.Clipboard.SetText(_summaryTextEditTwo.Text)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143385732)), 5000)
             End If
         Catch
@@ -631,7 +631,7 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             ' An empty caption, or a clipboard held by another process, makes SetText throw. The
             ' catch then skips the notice.
-            System.Windows.Forms.Clipboard.SetText(BarSplitButtonItem6.Caption)
+            System.Windows.Forms.Clipboard.SetText(_cancelMenuItem.Caption)
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143385732)), 5000)
         Catch
         End Try

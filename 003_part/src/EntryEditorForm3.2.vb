@@ -77,51 +77,51 @@ Partial Public NotInheritable Class EntryEditorForm3
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me._lineUnitLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._lineQuantityTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._linePriceLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._linePriceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineTotalTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineTaxTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineTaxLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._lineDiscountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineDiscountLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._lineWeightTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineVolumeTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineReferenceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._lineDueTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._lineOwnerLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._lineExtraTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._footerTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerNoteTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerAmountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerTaxTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerTotalTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerDiscountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerShippingTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerRateTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerQuantityTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerWeightTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerVolumeTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerDueTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerExtraTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerRefTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerCurrencyTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerUnitTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerOwnerTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerStatusTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerTypeTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._footerRegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._footerRegionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._footerPeriodTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._headerGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._headerTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.PrimaryEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.HeaderCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit06 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit33 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit05 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetNoteTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetInputTextBox08 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit32 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetCustomerLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit02 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit04 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit10 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit06 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetReferenceCodeTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit03 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit09 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit02 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTextEdit05 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNotesGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.GetExtraTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit08 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit04 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetInputTextBox07 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetInputTextBox06 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetInputTextBox05 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit27 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit29 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit25 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit21 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit19 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit17 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit15 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit13 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit34 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit11 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit07 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit03 = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirdAmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetRegionDetailEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUpEdit07 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetInfoLabel03 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetInputTextBox02 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetGroupControl01 = New DevExpress.XtraEditors.GroupControl()
+        Me.GetReferenceValueEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit23 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetInfoLabel05 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetInputTextBox04 = New DevExpress.XtraEditors.TextEdit()
         Me.CodeEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
         Me.NoteEdit = New DevExpress.XtraEditors.TextEdit()
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me.SupplierNoteLabel = New DevExpress.XtraEditors.LabelControl()
         Me.RegionLookup = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.RegionGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.RegionEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit12 = New DevExpress.XtraEditors.TextEdit()
         Me.RegionCodeEdit = New DevExpress.XtraEditors.TextEdit()
         Me.RegionNameEdit = New DevExpress.XtraEditors.TextEdit()
         Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
@@ -194,15 +194,15 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._extraLabelEighteen = New DevExpress.XtraEditors.LabelControl()
         Me._extraLabelNineteen = New DevExpress.XtraEditors.LabelControl()
         Me._extraLabelTwenty = New DevExpress.XtraEditors.LabelControl()
-        Me._isActiveCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me._isDefaultCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me._saveMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetOptionCheck06 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetArchivedCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetClearFilterItem = New DevExpress.XtraBars.BarButtonItem()
         Me._cancelMenuItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._printMenuItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._exportMenuItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._importMenuItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._deleteMenuItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._newMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetToolbarButton09 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetSaveItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetImportItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetEditItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetExportItem = New DevExpress.XtraBars.BarButtonItem()
         Me._helpButton = New DevExpress.XtraEditors.SimpleButton()
         Me._statusBarItem = New DevExpress.XtraBars.BarStaticItem()
         Me._fileSubItem = New DevExpress.XtraBars.BarSubItem()
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._replaceMenuItem = New DevExpress.XtraBars.BarButtonItem()
         Me._sortMenuItem = New DevExpress.XtraBars.BarButtonItem()
         Me._filterMenuItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._refreshMenuItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetRefreshItem = New DevExpress.XtraBars.BarButtonItem()
         Me._viewSubItem = New DevExpress.XtraBars.BarSubItem()
         Me._toolsSubItem = New DevExpress.XtraBars.BarSubItem()
         Me._optionsMenuItem = New DevExpress.XtraBars.BarButtonItem()
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._closeLabel = New LabelControl()
         Me._closeTextEdit = New TextEdit()
         Me._closeMenuItem = New BarButtonItem()
-        Me._closeNoteTextEdit = New TextEdit()
+        Me.GetPriceTextBox = New TextEdit()
         Me._browseButton = New SimpleButton()
         Me._browseMenuItem = New BarButtonItem()
         Me._addButton = New SimpleButton()
@@ -254,11 +254,11 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._copyButton = New SimpleButton()
         Me._pasteButton = New SimpleButton()
         Me._undoButton = New SimpleButton()
-        Me._activeCheck = New CheckEdit()
-        Me._requiredCheck = New CheckEdit()
-        Me._lockedCheck = New CheckEdit()
-        Me._printCheck = New CheckEdit()
-        Me._exportCheck = New CheckEdit()
+        Me.GetActiveCheckEdit = New CheckEdit()
+        Me.GetOptionCheck03 = New CheckEdit()
+        Me.GetOptionCheck02 = New CheckEdit()
+        Me.GetOptionCheck05 = New CheckEdit()
+        Me.GetOptionCheck04 = New CheckEdit()
         Me._applyFilterButton = New SimpleButton()
         Me._applyMenuItem = New BarButtonItem()
         Me._visibleCheck = New CheckEdit()
@@ -267,7 +267,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._firstButton = New SimpleButton()
         Me._pageLabel = New LabelControl()
         Me._totalPagesLabel = New LabelControl()
-        Me._pageLookUp = New LookUpEdit()
+        Me.GetChannelLookUp = New LookUpEdit()
         Me._pageInfoLabel = New LabelControl()
         Me._pageTextEdit = New TextEdit()
         Me._moreSubItem = New BarSubItem()
@@ -276,8 +276,8 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._moreStatusItem = New BarStaticItem()
         Me._summaryTextEditOne = New TextEdit()
         Me._summaryTextEditTwo = New TextEdit()
-        Me._summaryTextEditThree = New TextEdit()
-        Me._summaryTextEditFour = New TextEdit()
+        Me.GetFirstLineEdit = New TextEdit()
+        Me.GetInputTextBox03 = New TextEdit()
         Me._summaryTextEditFive = New TextEdit()
         Me._summaryLabel = New LabelControl()
         Me._barManager = New DevExpress.XtraBars.BarManager()
@@ -287,56 +287,56 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._bottomDock = New DevExpress.XtraBars.BarDockControl()
         Me._leftDock = New DevExpress.XtraBars.BarDockControl()
         Me._rightDock = New DevExpress.XtraBars.BarDockControl()
-        Me._filterGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.GetGroupControl02 = New DevExpress.XtraEditors.GroupControl()
         Me._refreshButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._categoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._categoryLabel = New DevExpress.XtraEditors.LabelControl()
         Me._resetButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._nameTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._startDateEdit2 = New DevExpress.XtraEditors.DateEdit()
-        Me._regionLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetNameTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetStartDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetRegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._regionLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me._dateLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me._searchButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._statusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._statusLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me._nameLabel = New DevExpress.XtraEditors.LabelControl()
         Me._codeTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._detailGroup = New DevExpress.XtraEditors.GroupControl()
         Me._codeLabel = New DevExpress.XtraEditors.LabelControl()
         Me._amountLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._ownerLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetOwnerLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._ownerLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._amountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._noteTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._typeLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._referenceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AmountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNoteTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTypeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetReferenceTextBox = New DevExpress.XtraEditors.TextEdit()
         Me._referenceLabel = New DevExpress.XtraEditors.LabelControl()
         Me._typeLabel = New DevExpress.XtraEditors.LabelControl()
         Me._saveButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._unitLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetUnitLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me._unitLabel = New DevExpress.XtraEditors.LabelControl()
         Me._cancelButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._currencyLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit01 = New DevExpress.XtraEditors.LookUpEdit()
         Me._currencyLabel = New DevExpress.XtraEditors.LabelControl()
         Me._rateTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._rateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._listGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.GetListGroup = New DevExpress.XtraEditors.GroupControl()
         Me._itemSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me._itemGridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me._partSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me._partGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me._quantityTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetQuantityTextBox = New DevExpress.XtraEditors.TextEdit()
         Me._quantityLabel = New DevExpress.XtraEditors.LabelControl()
         Me._totalLabel2 = New DevExpress.XtraEditors.LabelControl()
-        Me._totalTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTotalTextBox = New DevExpress.XtraEditors.TextEdit()
         Me._taxLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me._discountLabel = New DevExpress.XtraEditors.LabelControl()
         Me._shippingLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._shippingTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._discountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._taxTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._summaryGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.GetSetupEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetDiscountTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTaxTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSummaryGroup = New DevExpress.XtraEditors.GroupControl()
         Me._linesGroup = New DevExpress.XtraEditors.GroupControl()
         Me._lineSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me._lineGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
@@ -349,20 +349,20 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._barManager.DockControls.Add(Me._bottomDock)
         Me._barManager.DockControls.Add(Me._leftDock)
         Me._barManager.DockControls.Add(Me._rightDock)
-        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me._saveMenuItem, Me._cancelMenuItem, Me._printMenuItem, Me._exportMenuItem, Me._importMenuItem, Me._deleteMenuItem, _
-            Me._newMenuItem, Me._statusBarItem, Me._fileSubItem, Me._copyMenuItem, Me._pasteMenuItem, Me._undoMenuItem, _
+        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.GetClearFilterItem, Me._cancelMenuItem, Me.GetToolbarButton09, Me.GetSaveItem, Me.GetImportItem, Me.GetEditItem, _
+            Me.GetExportItem, Me._statusBarItem, Me._fileSubItem, Me._copyMenuItem, Me._pasteMenuItem, Me._undoMenuItem, _
             Me._redoMenuItem, Me._editSubItem, Me._findMenuItem, Me._replaceMenuItem, Me._sortMenuItem, Me._filterMenuItem, _
-            Me._refreshMenuItem, Me._viewSubItem, Me._toolsSubItem, Me._optionsMenuItem, Me._aboutMenuItem, Me._lockMenuItem, _
+            Me.GetRefreshItem, Me._viewSubItem, Me._toolsSubItem, Me._optionsMenuItem, Me._aboutMenuItem, Me._lockMenuItem, _
             Me._unlockMenuItem, Me._approveMenuItem, Me._rejectMenuItem, Me._archiveMenuItem, Me._restoreMenuItem, Me._historyMenuItem, _
             Me._auditMenuItem, Me._reportMenuItem, Me._chartMenuItem, Me._mailMenuItem, Me._attachMenuItem, Me._detachMenuItem, _
             Me._linkMenuItem, Me._unlinkMenuItem, Me._shareMenuItem, Me._printPreviewMenuItem, Me._logMenuItem, Me._closeMenuItem, _
             Me._browseMenuItem, Me._pickMenuItem, Me._applyMenuItem, Me._moreSubItem, Me._moreMenuItemOne, Me._moreMenuItemTwo, _
             Me._moreStatusItem})
         Me._barManager.Form = Me
-        Me._mainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me._saveMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._cancelMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._printMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._exportMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._importMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._deleteMenuItem), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me._newMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._statusBarItem), New DevExpress.XtraBars.LinkPersistInfo(Me._fileSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._copyMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._pasteMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._undoMenuItem), _
+        Me._mainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.GetClearFilterItem), New DevExpress.XtraBars.LinkPersistInfo(Me._cancelMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetToolbarButton09), New DevExpress.XtraBars.LinkPersistInfo(Me.GetSaveItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetImportItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetEditItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me.GetExportItem), New DevExpress.XtraBars.LinkPersistInfo(Me._statusBarItem), New DevExpress.XtraBars.LinkPersistInfo(Me._fileSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._copyMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._pasteMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._undoMenuItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me._redoMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._editSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._findMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._replaceMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._sortMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._filterMenuItem), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me._refreshMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._viewSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._toolsSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._optionsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._aboutMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._lockMenuItem), _
+            New DevExpress.XtraBars.LinkPersistInfo(Me.GetRefreshItem), New DevExpress.XtraBars.LinkPersistInfo(Me._viewSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._toolsSubItem), New DevExpress.XtraBars.LinkPersistInfo(Me._optionsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._aboutMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._lockMenuItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me._unlockMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._approveMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._rejectMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._archiveMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._restoreMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._historyMenuItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me._auditMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._reportMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._chartMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._mailMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._attachMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._detachMenuItem), _
             New DevExpress.XtraBars.LinkPersistInfo(Me._linkMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._unlinkMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._shareMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._printPreviewMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._logMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._closeMenuItem), _
@@ -376,51 +376,51 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._leftDock.Manager = Me._barManager
         Me._rightDock.Dock = System.Windows.Forms.DockStyle.Right
         Me._rightDock.Manager = Me._barManager
-        Me._lineUnitLookUp.Name = "_lineUnitLookUp"
-        Me._lineQuantityTextEdit.Name = "_lineQuantityTextEdit"
-        Me._linePriceLookUp.Name = "_linePriceLookUp"
-        Me._linePriceTextEdit.Name = "_linePriceTextEdit"
-        Me._lineTotalTextEdit.Name = "_lineTotalTextEdit"
-        Me._lineTaxTextEdit.Name = "_lineTaxTextEdit"
-        Me._lineTaxLookUp.Name = "_lineTaxLookUp"
-        Me._lineDiscountTextEdit.Name = "_lineDiscountTextEdit"
-        Me._lineDiscountLookUp.Name = "_lineDiscountLookUp"
-        Me._lineWeightTextEdit.Name = "_lineWeightTextEdit"
-        Me._lineVolumeTextEdit.Name = "_lineVolumeTextEdit"
-        Me._lineReferenceTextEdit.Name = "_lineReferenceTextEdit"
-        Me._lineStatusLookUp.Name = "_lineStatusLookUp"
-        Me._lineDueTextEdit.Name = "_lineDueTextEdit"
-        Me._lineOwnerLookUp.Name = "_lineOwnerLookUp"
-        Me._lineExtraTextEdit.Name = "_lineExtraTextEdit"
-        Me._footerGroup.Name = "_footerGroup"
-        Me._footerTextEdit.Name = "_footerTextEdit"
-        Me._footerNoteTextEdit.Name = "_footerNoteTextEdit"
-        Me._footerCodeTextEdit.Name = "_footerCodeTextEdit"
-        Me._footerAmountTextEdit.Name = "_footerAmountTextEdit"
-        Me._footerTaxTextEdit.Name = "_footerTaxTextEdit"
-        Me._footerTotalTextEdit.Name = "_footerTotalTextEdit"
-        Me._footerDiscountTextEdit.Name = "_footerDiscountTextEdit"
-        Me._footerShippingTextEdit.Name = "_footerShippingTextEdit"
-        Me._footerRateTextEdit.Name = "_footerRateTextEdit"
-        Me._footerQuantityTextEdit.Name = "_footerQuantityTextEdit"
-        Me._footerWeightTextEdit.Name = "_footerWeightTextEdit"
-        Me._footerVolumeTextEdit.Name = "_footerVolumeTextEdit"
-        Me._footerDueTextEdit.Name = "_footerDueTextEdit"
-        Me._footerExtraTextEdit.Name = "_footerExtraTextEdit"
-        Me._footerRefTextEdit.Name = "_footerRefTextEdit"
-        Me._footerCurrencyTextEdit.Name = "_footerCurrencyTextEdit"
-        Me._footerUnitTextEdit.Name = "_footerUnitTextEdit"
-        Me._footerOwnerTextEdit.Name = "_footerOwnerTextEdit"
-        Me._footerStatusTextEdit.Name = "_footerStatusTextEdit"
-        Me._footerTypeTextEdit.Name = "_footerTypeTextEdit"
-        Me._footerRegionLookUp.Name = "_footerRegionLookUp"
-        Me._footerRegionLabel.Name = "_footerRegionLabel"
-        Me._footerPeriodTextEdit.Name = "_footerPeriodTextEdit"
-        Me._headerGroup.Name = "_headerGroup"
-        Me._headerTextEdit.Name = "_headerTextEdit"
-        Me.PrimaryEdit.Name = "PrimaryEdit"
-        Me.TitleLabel.Name = "TitleLabel"
-        Me.HeaderCodeTextEdit.Name = "HeaderCodeTextEdit"
+        Me.GetLookUpEdit06.Name = "_lineUnitLookUp"
+        Me.GetTextEdit33.Name = "_lineQuantityTextEdit"
+        Me.GetLookUpEdit05.Name = "_linePriceLookUp"
+        Me.GetNoteTextBox.Name = "_linePriceTextEdit"
+        Me.GetInputTextBox08.Name = "_lineTotalTextEdit"
+        Me.GetTextEdit32.Name = "_lineTaxTextEdit"
+        Me.GetCustomerLookUp.Name = "_lineTaxLookUp"
+        Me.GetTextEdit02.Name = "_lineDiscountTextEdit"
+        Me.GetLookUpEdit04.Name = "_lineDiscountLookUp"
+        Me.GetTextEdit10.Name = "_lineWeightTextEdit"
+        Me.GetTextEdit06.Name = "_lineVolumeTextEdit"
+        Me.GetReferenceCodeTextBox.Name = "_lineReferenceTextEdit"
+        Me.GetLookUpEdit03.Name = "_lineStatusLookUp"
+        Me.GetTextEdit09.Name = "_lineDueTextEdit"
+        Me.GetLookUpEdit02.Name = "_lineOwnerLookUp"
+        Me.GetTextEdit05.Name = "_lineExtraTextEdit"
+        Me.GetNotesGroup.Name = "_footerGroup"
+        Me.GetExtraTextBox.Name = "_footerTextEdit"
+        Me.GetTextEdit08.Name = "_footerNoteTextEdit"
+        Me.GetTextEdit04.Name = "_footerCodeTextEdit"
+        Me.GetInputTextBox07.Name = "_footerAmountTextEdit"
+        Me.GetInputTextBox06.Name = "_footerTaxTextEdit"
+        Me.GetInputTextBox05.Name = "_footerTotalTextEdit"
+        Me.GetTextEdit27.Name = "_footerDiscountTextEdit"
+        Me.GetTextEdit29.Name = "_footerShippingTextEdit"
+        Me.GetTextEdit25.Name = "_footerRateTextEdit"
+        Me.GetTextEdit21.Name = "_footerQuantityTextEdit"
+        Me.GetTextEdit19.Name = "_footerWeightTextEdit"
+        Me.GetTextEdit17.Name = "_footerVolumeTextEdit"
+        Me.GetTextEdit15.Name = "_footerDueTextEdit"
+        Me.GetTextEdit13.Name = "_footerExtraTextEdit"
+        Me.GetTextEdit34.Name = "_footerRefTextEdit"
+        Me.GetTextEdit11.Name = "_footerCurrencyTextEdit"
+        Me.GetTextEdit07.Name = "_footerUnitTextEdit"
+        Me.GetTextEdit03.Name = "_footerOwnerTextEdit"
+        Me.ThirdAmountEdit.Name = "_footerStatusTextEdit"
+        Me.GetRegionDetailEdit.Name = "_footerTypeTextEdit"
+        Me.GetLookUpEdit07.Name = "_footerRegionLookUp"
+        Me.GetInfoLabel03.Name = "_footerRegionLabel"
+        Me.GetInputTextBox02.Name = "_footerPeriodTextEdit"
+        Me.GetGroupControl01.Name = "_headerGroup"
+        Me.GetReferenceValueEdit.Name = "_headerTextEdit"
+        Me.GetTextEdit23.Name = "PrimaryEdit"
+        Me.GetInfoLabel05.Name = "TitleLabel"
+        Me.GetInputTextBox04.Name = "HeaderCodeTextEdit"
         Me.CodeEdit.Name = "CodeEdit"
         Me.ReferenceEdit.Name = "ReferenceEdit"
         Me.NoteEdit.Name = "NoteEdit"
@@ -457,7 +457,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me.SupplierContactEdit.Name = "SupplierContactEdit"
         Me.SupplierNoteLabel.Name = "SupplierNoteLabel"
         Me.RegionLookup.Name = "RegionLookup"
-        Me.RegionEdit.Name = "RegionEdit"
+        Me.GetTextEdit12.Name = "RegionEdit"
         Me.RegionCodeEdit.Name = "RegionCodeEdit"
         Me.RegionNameEdit.Name = "RegionNameEdit"
         Me.RegionLabel.Name = "RegionLabel"
@@ -488,13 +488,13 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._extraLabelEighteen.Name = "_extraLabelEighteen"
         Me._extraLabelNineteen.Name = "_extraLabelNineteen"
         Me._extraLabelTwenty.Name = "_extraLabelTwenty"
-        Me._isActiveCheck.Name = "_isActiveCheck"
-        Me._isDefaultCheck.Name = "_isDefaultCheck"
+        Me.GetOptionCheck06.Name = "_isActiveCheck"
+        Me.GetArchivedCheckEdit.Name = "_isDefaultCheck"
         Me._helpButton.Name = "_helpButton"
         Me._closeButton.Name = "_closeButton"
         Me._closeLabel.Name = "_closeLabel"
         Me._closeTextEdit.Name = "_closeTextEdit"
-        Me._closeNoteTextEdit.Name = "_closeNoteTextEdit"
+        Me.GetPriceTextBox.Name = "_closeNoteTextEdit"
         Me._browseButton.Name = "_browseButton"
         Me._addButton.Name = "_addButton"
         Me._editButton.Name = "_editButton"
@@ -504,11 +504,11 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._copyButton.Name = "_copyButton"
         Me._pasteButton.Name = "_pasteButton"
         Me._undoButton.Name = "_undoButton"
-        Me._activeCheck.Name = "_activeCheck"
-        Me._requiredCheck.Name = "_requiredCheck"
-        Me._lockedCheck.Name = "_lockedCheck"
-        Me._printCheck.Name = "_printCheck"
-        Me._exportCheck.Name = "_exportCheck"
+        Me.GetActiveCheckEdit.Name = "_activeCheck"
+        Me.GetOptionCheck03.Name = "_requiredCheck"
+        Me.GetOptionCheck02.Name = "_lockedCheck"
+        Me.GetOptionCheck05.Name = "_printCheck"
+        Me.GetOptionCheck04.Name = "_exportCheck"
         Me._applyFilterButton.Name = "_applyFilterButton"
         Me._visibleCheck.Name = "_visibleCheck"
         Me._previousButton.Name = "_previousButton"
@@ -516,63 +516,63 @@ Partial Public NotInheritable Class EntryEditorForm3
         Me._firstButton.Name = "_firstButton"
         Me._pageLabel.Name = "_pageLabel"
         Me._totalPagesLabel.Name = "_totalPagesLabel"
-        Me._pageLookUp.Name = "_pageLookUp"
+        Me.GetChannelLookUp.Name = "_pageLookUp"
         Me._pageInfoLabel.Name = "_pageInfoLabel"
         Me._pageTextEdit.Name = "_pageTextEdit"
         Me._summaryTextEditOne.Name = "_summaryTextEditOne"
         Me._summaryTextEditTwo.Name = "_summaryTextEditTwo"
-        Me._summaryTextEditThree.Name = "_summaryTextEditThree"
-        Me._summaryTextEditFour.Name = "_summaryTextEditFour"
+        Me.GetFirstLineEdit.Name = "_summaryTextEditThree"
+        Me.GetInputTextBox03.Name = "_summaryTextEditFour"
         Me._summaryTextEditFive.Name = "_summaryTextEditFive"
         Me._summaryLabel.Name = "_summaryLabel"
-        Me._filterGroup.Name = "_filterGroup"
+        Me.GetGroupControl02.Name = "_filterGroup"
         Me._refreshButton.Name = "_refreshButton"
-        Me._categoryLookUp.Name = "_categoryLookUp"
+        Me.GetCategoryLookUp.Name = "_categoryLookUp"
         Me._categoryLabel.Name = "_categoryLabel"
         Me._resetButton.Name = "_resetButton"
-        Me._nameTextEdit.Name = "_nameTextEdit"
-        Me._startDateEdit2.Name = "_startDateEdit2"
-        Me._regionLookUp2.Name = "_regionLookUp2"
+        Me.GetNameTextBox.Name = "_nameTextEdit"
+        Me.GetStartDateEdit.Name = "_startDateEdit2"
+        Me.GetRegionLookUp.Name = "_regionLookUp2"
         Me._regionLabel2.Name = "_regionLabel2"
         Me._dateLabel2.Name = "_dateLabel2"
         Me._searchButton.Name = "_searchButton"
-        Me._statusLookUp.Name = "_statusLookUp"
+        Me.GetStatusLookUp.Name = "_statusLookUp"
         Me._statusLabel2.Name = "_statusLabel2"
         Me._nameLabel.Name = "_nameLabel"
         Me._codeTextEdit.Name = "_codeTextEdit"
         Me._detailGroup.Name = "_detailGroup"
         Me._codeLabel.Name = "_codeLabel"
         Me._amountLabel.Name = "_amountLabel"
-        Me._ownerLookUp.Name = "_ownerLookUp"
+        Me.GetOwnerLookUp.Name = "_ownerLookUp"
         Me._ownerLabel.Name = "_ownerLabel"
-        Me._amountTextEdit.Name = "_amountTextEdit"
-        Me._noteTextEdit.Name = "_noteTextEdit"
-        Me._typeLookUp.Name = "_typeLookUp"
-        Me._referenceTextEdit.Name = "_referenceTextEdit"
+        Me.AmountTextEdit.Name = "_amountTextEdit"
+        Me.GetNoteTextEdit.Name = "_noteTextEdit"
+        Me.GetTypeLookUp.Name = "_typeLookUp"
+        Me.GetReferenceTextBox.Name = "_referenceTextEdit"
         Me._referenceLabel.Name = "_referenceLabel"
         Me._typeLabel.Name = "_typeLabel"
         Me._saveButton.Name = "_saveButton"
-        Me._unitLookUp.Name = "_unitLookUp"
+        Me.GetUnitLookUp.Name = "_unitLookUp"
         Me._unitLabel.Name = "_unitLabel"
         Me._cancelButton.Name = "_cancelButton"
-        Me._currencyLookUp.Name = "_currencyLookUp"
+        Me.GetLookUpEdit01.Name = "_currencyLookUp"
         Me._currencyLabel.Name = "_currencyLabel"
         Me._rateTextEdit.Name = "_rateTextEdit"
         Me._rateLabel.Name = "_rateLabel"
-        Me._listGroup.Name = "_listGroup"
+        Me.GetListGroup.Name = "_listGroup"
         Me._itemSearchLookUp.Name = "_itemSearchLookUp"
         Me._partSearchLookUp.Name = "_partSearchLookUp"
-        Me._quantityTextEdit.Name = "_quantityTextEdit"
+        Me.GetQuantityTextBox.Name = "_quantityTextEdit"
         Me._quantityLabel.Name = "_quantityLabel"
         Me._totalLabel2.Name = "_totalLabel2"
-        Me._totalTextEdit.Name = "_totalTextEdit"
+        Me.GetTotalTextBox.Name = "_totalTextEdit"
         Me._taxLabel2.Name = "_taxLabel2"
         Me._discountLabel.Name = "_discountLabel"
         Me._shippingLabel.Name = "_shippingLabel"
-        Me._shippingTextEdit.Name = "_shippingTextEdit"
-        Me._discountTextEdit.Name = "_discountTextEdit"
-        Me._taxTextEdit.Name = "_taxTextEdit"
-        Me._summaryGroup.Name = "_summaryGroup"
+        Me.GetSetupEdit.Name = "_shippingTextEdit"
+        Me.GetDiscountTextBox.Name = "_discountTextEdit"
+        Me.GetTaxTextBox.Name = "_taxTextEdit"
+        Me.GetSummaryGroup.Name = "_summaryGroup"
         Me._linesGroup.Name = "_linesGroup"
         Me._lineSearchLookUp.Name = "_lineSearchLookUp"
         Me._lineNoteTextEdit.Name = "_lineNoteTextEdit"
@@ -581,39 +581,39 @@ Partial Public NotInheritable Class EntryEditorForm3
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._lineUnitLookUp, Me._lineQuantityTextEdit, Me._linePriceLookUp, Me._linePriceTextEdit, Me._lineTotalTextEdit, Me._lineTaxTextEdit, _
-            Me._lineTaxLookUp, Me._lineDiscountTextEdit, Me._lineDiscountLookUp, Me._lineWeightTextEdit, Me._lineVolumeTextEdit, Me._lineReferenceTextEdit, _
-            Me._lineStatusLookUp, Me._lineDueTextEdit, Me._lineOwnerLookUp, Me._lineExtraTextEdit, Me._footerGroup, Me._footerTextEdit, _
-            Me._footerNoteTextEdit, Me._footerCodeTextEdit, Me._footerAmountTextEdit, Me._footerTaxTextEdit, Me._footerTotalTextEdit, Me._footerDiscountTextEdit, _
-            Me._footerShippingTextEdit, Me._footerRateTextEdit, Me._footerQuantityTextEdit, Me._footerWeightTextEdit, Me._footerVolumeTextEdit, Me._footerDueTextEdit, _
-            Me._footerExtraTextEdit, Me._footerRefTextEdit, Me._footerCurrencyTextEdit, Me._footerUnitTextEdit, Me._footerOwnerTextEdit, Me._footerStatusTextEdit, _
-            Me._footerTypeTextEdit, Me._footerRegionLookUp, Me._footerRegionLabel, Me._footerPeriodTextEdit, Me._headerGroup, Me._headerTextEdit, _
-            Me.PrimaryEdit, Me.TitleLabel, Me.HeaderCodeTextEdit, Me.CodeEdit, Me.ReferenceEdit, Me.NoteEdit, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetLookUpEdit06, Me.GetTextEdit33, Me.GetLookUpEdit05, Me.GetNoteTextBox, Me.GetInputTextBox08, Me.GetTextEdit32, _
+            Me.GetCustomerLookUp, Me.GetTextEdit02, Me.GetLookUpEdit04, Me.GetTextEdit10, Me.GetTextEdit06, Me.GetReferenceCodeTextBox, _
+            Me.GetLookUpEdit03, Me.GetTextEdit09, Me.GetLookUpEdit02, Me.GetTextEdit05, Me.GetNotesGroup, Me.GetExtraTextBox, _
+            Me.GetTextEdit08, Me.GetTextEdit04, Me.GetInputTextBox07, Me.GetInputTextBox06, Me.GetInputTextBox05, Me.GetTextEdit27, _
+            Me.GetTextEdit29, Me.GetTextEdit25, Me.GetTextEdit21, Me.GetTextEdit19, Me.GetTextEdit17, Me.GetTextEdit15, _
+            Me.GetTextEdit13, Me.GetTextEdit34, Me.GetTextEdit11, Me.GetTextEdit07, Me.GetTextEdit03, Me.ThirdAmountEdit, _
+            Me.GetRegionDetailEdit, Me.GetLookUpEdit07, Me.GetInfoLabel03, Me.GetInputTextBox02, Me.GetGroupControl01, Me.GetReferenceValueEdit, _
+            Me.GetTextEdit23, Me.GetInfoLabel05, Me.GetInputTextBox04, Me.CodeEdit, Me.ReferenceEdit, Me.NoteEdit, _
             Me.HeaderLabel, Me.SubtitleLabel, Me.FooterLabel, Me.AmountEdit, Me.QuantityEdit, Me.PriceEdit, _
             Me.DiscountEdit, Me.TotalLabel, Me.TaxLabel, Me.ShippingEdit, Me.GrandTotalLabel, Me.DateLabel, _
             Me.TimeLabel, Me.StartDateEdit, Me.EndDateEdit, Me.OwnerEdit, Me.ContactEdit, Me.StatusLabel, _
             Me.PriorityLabel, Me.CategoryEdit, Me.ReasonLabel, Me.ItemLookup, Me.ItemCountLabel, Me.ItemTotalLabel, _
             Me.CommentMemo, Me.CommentLabel, Me.SupplierEdit, Me.SupplierLabel, Me.SupplierLookup, Me.SupplierCodeLabel, _
-            Me.SupplierContactEdit, Me.SupplierNoteLabel, Me.RegionLookup, Me.RegionEdit, Me.RegionCodeEdit, Me.RegionNameEdit, _
+            Me.SupplierContactEdit, Me.SupplierNoteLabel, Me.RegionLookup, Me.GetTextEdit12, Me.RegionCodeEdit, Me.RegionNameEdit, _
             Me.RegionLabel, Me.ZoneEdit, Me.ZoneLabel, Me.AreaLabel, Me.AreaEdit, Me.AreaNoteLabel, _
             Me.AreaNoteEdit, Me.AreaNameLabel, Me.BranchEdit, Me.BranchCodeEdit, Me.BranchNameEdit, Me.BranchContactEdit, _
             Me.BranchLabel, Me.BranchNoteLabel, Me.RemarksMemo, Me.RemarksLabel, Me.RemarksEdit, Me.RemarksTitleLabel, _
             Me.AccountLookup, Me.AccountLabel, Me.AccountEdit, Me._extraTextEditFourteen, Me._extraLabelSeventeen, Me._extraSearchLookUpFour, _
-            Me._extraTextEditFifteen, Me._extraLabelEighteen, Me._extraLabelNineteen, Me._extraLabelTwenty, Me._isActiveCheck, Me._isDefaultCheck, _
-            Me._helpButton, Me._closeButton, Me._closeLabel, Me._closeTextEdit, Me._closeNoteTextEdit, Me._browseButton, _
+            Me._extraTextEditFifteen, Me._extraLabelEighteen, Me._extraLabelNineteen, Me._extraLabelTwenty, Me.GetOptionCheck06, Me.GetArchivedCheckEdit, _
+            Me._helpButton, Me._closeButton, Me._closeLabel, Me._closeTextEdit, Me.GetPriceTextBox, Me._browseButton, _
             Me._addButton, Me._editButton, Me._removeButton, Me._moveUpButton, Me._moveDownButton, Me._copyButton, _
-            Me._pasteButton, Me._undoButton, Me._activeCheck, Me._requiredCheck, Me._lockedCheck, Me._printCheck, _
-            Me._exportCheck, Me._applyFilterButton, Me._visibleCheck, Me._previousButton, Me._nextButton, Me._firstButton, _
-            Me._pageLabel, Me._totalPagesLabel, Me._pageLookUp, Me._pageInfoLabel, Me._pageTextEdit, Me._summaryTextEditOne, _
-            Me._summaryTextEditTwo, Me._summaryTextEditThree, Me._summaryTextEditFour, Me._summaryTextEditFive, Me._summaryLabel, Me._filterGroup, _
-            Me._refreshButton, Me._categoryLookUp, Me._categoryLabel, Me._resetButton, Me._nameTextEdit, Me._startDateEdit2, _
-            Me._regionLookUp2, Me._regionLabel2, Me._dateLabel2, Me._searchButton, Me._statusLookUp, Me._statusLabel2, _
-            Me._nameLabel, Me._codeTextEdit, Me._detailGroup, Me._codeLabel, Me._amountLabel, Me._ownerLookUp, _
-            Me._ownerLabel, Me._amountTextEdit, Me._noteTextEdit, Me._typeLookUp, Me._referenceTextEdit, Me._referenceLabel, _
-            Me._typeLabel, Me._saveButton, Me._unitLookUp, Me._unitLabel, Me._cancelButton, Me._currencyLookUp, _
-            Me._currencyLabel, Me._rateTextEdit, Me._rateLabel, Me._listGroup, Me._itemSearchLookUp, Me._partSearchLookUp, _
-            Me._quantityTextEdit, Me._quantityLabel, Me._totalLabel2, Me._totalTextEdit, Me._taxLabel2, Me._discountLabel, _
-            Me._shippingLabel, Me._shippingTextEdit, Me._discountTextEdit, Me._taxTextEdit, Me._summaryGroup, Me._linesGroup, _
+            Me._pasteButton, Me._undoButton, Me.GetActiveCheckEdit, Me.GetOptionCheck03, Me.GetOptionCheck02, Me.GetOptionCheck05, _
+            Me.GetOptionCheck04, Me._applyFilterButton, Me._visibleCheck, Me._previousButton, Me._nextButton, Me._firstButton, _
+            Me._pageLabel, Me._totalPagesLabel, Me.GetChannelLookUp, Me._pageInfoLabel, Me._pageTextEdit, Me._summaryTextEditOne, _
+            Me._summaryTextEditTwo, Me.GetFirstLineEdit, Me.GetInputTextBox03, Me._summaryTextEditFive, Me._summaryLabel, Me.GetGroupControl02, _
+            Me._refreshButton, Me.GetCategoryLookUp, Me._categoryLabel, Me._resetButton, Me.GetNameTextBox, Me.GetStartDateEdit, _
+            Me.GetRegionLookUp, Me._regionLabel2, Me._dateLabel2, Me._searchButton, Me.GetStatusLookUp, Me._statusLabel2, _
+            Me._nameLabel, Me._codeTextEdit, Me._detailGroup, Me._codeLabel, Me._amountLabel, Me.GetOwnerLookUp, _
+            Me._ownerLabel, Me.AmountTextEdit, Me.GetNoteTextEdit, Me.GetTypeLookUp, Me.GetReferenceTextBox, Me._referenceLabel, _
+            Me._typeLabel, Me._saveButton, Me.GetUnitLookUp, Me._unitLabel, Me._cancelButton, Me.GetLookUpEdit01, _
+            Me._currencyLabel, Me._rateTextEdit, Me._rateLabel, Me.GetListGroup, Me._itemSearchLookUp, Me._partSearchLookUp, _
+            Me.GetQuantityTextBox, Me._quantityLabel, Me._totalLabel2, Me.GetTotalTextBox, Me._taxLabel2, Me._discountLabel, _
+            Me._shippingLabel, Me.GetSetupEdit, Me.GetDiscountTextBox, Me.GetTaxTextBox, Me.GetSummaryGroup, Me._linesGroup, _
             Me._lineSearchLookUp, Me._lineNoteTextEdit, Me._lineCodeTextEdit, Me._valueLabel})
         Me.Controls.Add(layout)
         Me.Controls.Add(Me._topDock)

@@ -1,9 +1,9 @@
 Partial Class EntryEditorForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents PrimaryEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents HeaderCodeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetInfoLabel05 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetInputTextBox04 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CodeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ReferenceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NoteEdit As DevExpress.XtraEditors.TextEdit
@@ -43,7 +43,7 @@ Partial Class EntryEditorForm3
     Friend WithEvents SupplierNoteLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RegionLookup As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents RegionGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents RegionEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit12 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RegionCodeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RegionNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl

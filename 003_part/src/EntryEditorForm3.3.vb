@@ -171,10 +171,10 @@ Partial Public NotInheritable Class EntryEditorForm3
                 End If
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407611), String.Empty) <> String.Empty Then
                     _amountText = SqlClauseBuilder.FindRowValue(_headerTable, CallerVerifier.GetString2(-1144123753), CInt(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407611), String.Empty)))
-                    ThirdProjectEdit().Text = _amountText
-                    ThirdProjectEdit().Tag = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407611), String.Empty)
+                    AreaNoteEdit().Text = _amountText
+                    AreaNoteEdit().Tag = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407611), String.Empty)
                 Else
-                    ThirdProjectEdit().Enabled = False
+                    AreaNoteEdit().Enabled = False
                     ThirdProjectCodeEdit().Enabled = False
                     ReferenceEdit().Enabled = False
                 End If

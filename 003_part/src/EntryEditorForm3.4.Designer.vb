@@ -9,15 +9,15 @@ Partial Class EntryEditorForm3
     Friend WithEvents _extraLabelEighteen As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _extraLabelNineteen As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _extraLabelTwenty As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _isActiveCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _isDefaultCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _saveMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetOptionCheck06 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetArchivedCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetClearFilterItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _cancelMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _printMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _exportMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _importMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _deleteMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _newMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetToolbarButton09 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSaveItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetImportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetEditItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetExportItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _helpButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _statusBarItem As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents _fileSubItem As DevExpress.XtraBars.BarSubItem
@@ -30,7 +30,7 @@ Partial Class EntryEditorForm3
     Friend WithEvents _replaceMenuItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _sortMenuItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _filterMenuItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _refreshMenuItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetRefreshItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _viewSubItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents _toolsSubItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents _optionsMenuItem As DevExpress.XtraBars.BarButtonItem

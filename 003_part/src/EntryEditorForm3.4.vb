@@ -41,7 +41,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     GetStartDateEdit.DateTime = CDate(dRow(CallerVerifier.GetString2(-1144104745)))
 
                     GetNameTextBox.Text = CStr(dRow(CallerVerifier.GetString2(-1143377890)))
-                    cmbCategory.Caption = CStr(dRow(CallerVerifier.GetString2(-1144124964)))
+                    _pasteMenuItem.Caption = CStr(dRow(CallerVerifier.GetString2(-1144124964)))
                     sSQLstring = CallerVerifier.GetString2(-1143417305) & dRow(CallerVerifier.GetString2(-1144733943)).ToString & CallerVerifier.GetString2(-1144100262)
                     GetInputTextBox02.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
 
@@ -80,20 +80,20 @@ Partial Public NotInheritable Class EntryEditorForm3
                     GridHelper.SetSearchLookUpValue(GetSupplierSearch, dRow(CallerVerifier.GetString2(-1144748299)), False)
                     GridHelper.SetSearchLookUpValue(GetWarehouseSearch, dRow(CallerVerifier.GetString2(-1144748359)), False)
 
-                    DescriptionEdit.EditValue = dRow(CallerVerifier.GetString2(-1143418857))
+                    _rateTextEdit.EditValue = dRow(CallerVerifier.GetString2(-1143418857))
                     AccountEdit.EditValue = dRow(CallerVerifier.GetString2(-1143430110))
                     RemarksEdit.EditValue = dRow(CallerVerifier.GetString2(-1143430019))
                     SupplierContactEdit.EditValue = dRow(CallerVerifier.GetString2(-1143409475))
                     SupplierEdit.EditValue = dRow(CallerVerifier.GetString2(-1143409856))
 
-                    GetInputTextBox01.Tag = dRow(CallerVerifier.GetString2(-1144735599))
+                    _extraTextEditFourteen.Tag = dRow(CallerVerifier.GetString2(-1144735599))
                     ' The lookup runs only for a positive id. Zero or less leaves the text empty,
                     ' while the Tag still holds the raw value.
                     If dRow(CallerVerifier.GetString2(-1144735599)) > 0 Then
                         sSQLstring = CallerVerifier.GetString2(-1143377419) & dRow(CallerVerifier.GetString2(-1144735599)) & CallerVerifier.GetString2(-1144198236)
-                        GetInputTextBox01.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
+                        _extraTextEditFourteen.Text = DataAccess.QueryStringOnConnection(sSQLstring, DataAccess.Connection)
                     Else
-                        GetInputTextBox01.Text = String.Empty
+                        _extraTextEditFourteen.Text = String.Empty
                     End If
 
                     CommentMemo.Text = CStr(dRow(CallerVerifier.GetString2(-1144237197)))
@@ -113,14 +113,14 @@ Partial Public NotInheritable Class EntryEditorForm3
                 ' This uses the same query prefix as AccountLookup, RegionLookup and
                 ' SupplierLookup. Only the column supplying the id differs.
                 ItemLookup.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377246) & dRow(CallerVerifier.GetString2(-1144733943))), DataAccess.Connection, 30)
-                GetToolbarStatic01.Caption = CallerVerifier.GetString2(-1143381574) & DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143377310) & dRow(CallerVerifier.GetString2(-1144733943))), DataAccess.Connection)
+                _copyMenuItem.Caption = CallerVerifier.GetString2(-1143381574) & DataAccess.QueryStringOnConnection(CStr(CallerVerifier.GetString2(-1143377310) & dRow(CallerVerifier.GetString2(-1144733943))), DataAccess.Connection)
 
                 If dRow(CallerVerifier.GetString2(-1144749336)) > 0 Then
                     GetLookUpEdit07.EditValue = DataAccess.QueryIntOnConnection(CStr(CallerVerifier.GetString2(-1143377372) & dRow(CallerVerifier.GetString2(-1144749336))), DataAccess.Connection, 30)
                     GetArchivedCheckEdit.Checked = True
-                    btnXZBook.Checked = True
+                    _visibleCheck.Checked = True
                 Else
-                    btnXZBook.Checked = False
+                    _visibleCheck.Checked = False
                 End If
 
                 sSQLstring = CallerVerifier.GetString2(-1143416236) & dRow(CallerVerifier.GetString2(-1144733943))
@@ -159,8 +159,8 @@ Partial Public NotInheritable Class EntryEditorForm3
                     nSum += ARow.Item(CallerVerifier.GetString2(-1144110079))
                     xdv += 1
                 Next
-                LineTotalEdit.EditValue = nSum
-                AreaEdit.EditValue = BranchEdit.EditValue + LineTotalEdit.EditValue
+                _summaryTextEditFive.EditValue = nSum
+                AreaEdit.EditValue = BranchEdit.EditValue + _summaryTextEditFive.EditValue
 
                 If dRow(CallerVerifier.GetString2(-1144749875)) > 0 Then
                     sSQLstring = CallerVerifier.GetString2(-1143377112) & dRow(CallerVerifier.GetString2(-1144749875))
@@ -265,7 +265,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 CodeEdit.EditValue = lineRow(CallerVerifier.GetString2(-1144212110))
                 NoteEdit.Text = CStr(lineRow(CallerVerifier.GetString2(-1143422278)))
             ElseIf slotIndex = 3 Then
-                LineNameEdit3.Text = CStr(lineRow(CallerVerifier.GetString2(-1144123753)))
+                _codeTextEdit.Text = CStr(lineRow(CallerVerifier.GetString2(-1144123753)))
                 LineValueEdit3.EditValue = lineRow(CallerVerifier.GetString2(-1144212110))
                 ReferenceEdit.Text = CStr(lineRow(CallerVerifier.GetString2(-1143422278)))
             End If
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 FindSlotIndex = 1
             ElseIf slotCode = RegionCodeEdit.Tag Then
                 FindSlotIndex = 2
-            ElseIf slotCode = LineNameEdit3.Tag Then
+            ElseIf slotCode = _codeTextEdit.Tag Then
                 FindSlotIndex = 3
             Else
                 FindSlotIndex = -1

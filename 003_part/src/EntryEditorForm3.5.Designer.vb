@@ -14,7 +14,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     Friend WithEvents _closeLabel As LabelControl
     Friend WithEvents _closeTextEdit As TextEdit
     Friend WithEvents _closeMenuItem As BarButtonItem
-    Friend WithEvents _closeNoteTextEdit As TextEdit
+    Friend WithEvents GetPriceTextBox As TextEdit
     Friend WithEvents _browseButton As SimpleButton
     Friend WithEvents _browseMenuItem As BarButtonItem
     Friend WithEvents _addButton As SimpleButton
@@ -26,11 +26,11 @@ Partial Public NotInheritable Class EntryEditorForm3
     Friend WithEvents _copyButton As SimpleButton
     Friend WithEvents _pasteButton As SimpleButton
     Friend WithEvents _undoButton As SimpleButton
-    Friend WithEvents _activeCheck As CheckEdit
-    Friend WithEvents _requiredCheck As CheckEdit
-    Friend WithEvents _lockedCheck As CheckEdit
-    Friend WithEvents _printCheck As CheckEdit
-    Friend WithEvents _exportCheck As CheckEdit
+    Friend WithEvents GetActiveCheckEdit As CheckEdit
+    Friend WithEvents GetOptionCheck03 As CheckEdit
+    Friend WithEvents GetOptionCheck02 As CheckEdit
+    Friend WithEvents GetOptionCheck05 As CheckEdit
+    Friend WithEvents GetOptionCheck04 As CheckEdit
     Friend WithEvents _applyFilterButton As SimpleButton
     Friend WithEvents _applyMenuItem As BarButtonItem
     Friend WithEvents _visibleCheck As CheckEdit
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     Friend WithEvents _firstButton As SimpleButton
     Friend WithEvents _pageLabel As LabelControl
     Friend WithEvents _totalPagesLabel As LabelControl
-    Friend WithEvents _pageLookUp As LookUpEdit
+    Friend WithEvents GetChannelLookUp As LookUpEdit
     Friend WithEvents _pageInfoLabel As LabelControl
     Friend WithEvents _pageTextEdit As TextEdit
     Friend WithEvents _moreSubItem As BarSubItem
@@ -48,8 +48,8 @@ Partial Public NotInheritable Class EntryEditorForm3
     Friend WithEvents _moreStatusItem As BarStaticItem
     Friend WithEvents _summaryTextEditOne As TextEdit
     Friend WithEvents _summaryTextEditTwo As TextEdit
-    Friend WithEvents _summaryTextEditThree As TextEdit
-    Friend WithEvents _summaryTextEditFour As TextEdit
+    Friend WithEvents GetFirstLineEdit As TextEdit
+    Friend WithEvents GetInputTextBox03 As TextEdit
     Friend WithEvents _summaryTextEditFive As TextEdit
     Friend WithEvents _summaryLabel As LabelControl
 End Class

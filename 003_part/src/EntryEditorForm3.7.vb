@@ -95,10 +95,10 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub OnAmountChanged5(ByVal sender As Object, ByVal e As System.EventArgs)
-        If TextEdit23.EditValue = 0 Then
-            TextEdit23.ForeColor = Color.Red
+        If _extraTextEditFifteen.EditValue = 0 Then
+            _extraTextEditFifteen.ForeColor = Color.Red
         Else
-            TextEdit23.ForeColor = Color.Black
+            _extraTextEditFifteen.ForeColor = Color.Black
         End If
         RecalculateTotals()
     End Sub
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             End If
             ' With plain Or, every condition here is evaluated, and any one of them failing shows
             ' the same message.
-            If DescriptionEdit.Text.Length = 0 Or GetNoteTextBox.EditValue = 0 Or
+            If _rateTextEdit.Text.Length = 0 Or GetNoteTextBox.EditValue = 0 Or
                 Not GridHelper.ValidateLookUpEdit(GetUnitLookUp, String.Empty, False, False) Or Not GridHelper.ValidateLookUpEdit(GetOwnerLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143375194)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
@@ -315,11 +315,11 @@ Partial Public NotInheritable Class EntryEditorForm3
             If GetActiveCheckEdit.Checked Then
                 AreaEdit.EditValue = grossTotal
                 BranchEdit.EditValue = taxTotal
-                NetAmountEdit.EditValue = AreaEdit.EditValue - BranchEdit.EditValue
+                _closeTextEdit.EditValue = AreaEdit.EditValue - BranchEdit.EditValue
             Else
                 BranchEdit.EditValue = grossTotal
-                NetAmountEdit.EditValue = taxTotal
-                AreaEdit.EditValue = BranchEdit.EditValue + NetAmountEdit.EditValue
+                _closeTextEdit.EditValue = taxTotal
+                AreaEdit.EditValue = BranchEdit.EditValue + _closeTextEdit.EditValue
             End If
 
         Catch ex As Exception

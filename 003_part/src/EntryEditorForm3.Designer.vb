@@ -8,56 +8,56 @@ Partial NotInheritable Class EntryEditorForm3
     Friend WithEvents _bottomDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents _leftDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents _rightDock As DevExpress.XtraBars.BarDockControl
-    Friend WithEvents _filterGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetGroupControl02 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _refreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _categoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _categoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _resetButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _nameTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _startDateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents _regionLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetNameTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetStartDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetRegionLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _regionLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _dateLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _searchButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _statusLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetStatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _statusLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _codeTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _detailGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _codeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _amountLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _ownerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetOwnerLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _ownerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _amountTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _noteTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _typeLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _referenceTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AmountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNoteTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTypeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetReferenceTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _referenceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _typeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _unitLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetUnitLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _unitLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _currencyLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit01 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _currencyLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _rateTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _rateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _listGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetListGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _itemSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _itemGridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _partSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _partGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _quantityTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetQuantityTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _quantityLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _totalLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _totalTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTotalTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _taxLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _discountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _shippingLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _shippingTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _discountTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _taxTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _summaryGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetSetupEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetDiscountTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTaxTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSummaryGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _linesGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _lineSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _lineGridView As DevExpress.XtraGrid.Views.Grid.GridView

@@ -72,7 +72,7 @@ Partial Public NotInheritable Class EntryForm2
                 wst_ln = rdng_srce.ReadLine()
 
                 rdng_srce.Close()
-                FirstLineLabel.Text = wst_ln
+                StartLabel.Text = wst_ln
                 If wst_ln IsNot Nothing AndAlso wst_ln.Length > 0 Then
                     pplList = wst_ln.Split(";"c)
                     ' A line with fewer than four fields is rejected before any field is mapped.
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class EntryForm2
                 Dim wst_ln As String
                 wst_ln = rdng_srce.ReadLine()
                 rdng_srce.Close()
-                FirstLineLabel.Text = wst_ln
+                StartLabel.Text = wst_ln
                 If wst_ln IsNot Nothing AndAlso wst_ln.Length > 0 Then
                     pplList = wst_ln.Split(";"c)
                     If pplList.Length >= 4 Then

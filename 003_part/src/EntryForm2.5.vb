@@ -83,13 +83,13 @@ Partial Public NotInheritable Class EntryForm2
     ''' AutoSaveCheck.
     ''' </summary>
     Private Sub SetControlsVisible(ByVal visible As Boolean)
-        OptionsLabel.Visible = visible
+        DateLabel.Visible = visible
         WarningLabel.Visible = visible
         KeyGrid.Visible = visible
         InfoLabel.Visible = visible
         IntervalSpin.Visible = visible
         LimitSpin.Visible = visible
-        LimitLabel.Visible = visible
+        TimeLabel.Visible = visible
     End Sub
 
 

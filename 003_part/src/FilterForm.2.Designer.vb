@@ -27,7 +27,7 @@ Partial NotInheritable Class FilterForm
     Friend WithEvents TenthBarButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents MainTabControl As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents MainTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents SecondTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PriceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents FirstLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl

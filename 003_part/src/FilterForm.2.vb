@@ -72,7 +72,7 @@ Partial Public NotInheritable Class FilterForm
             ' The first check closes the form for every record. This one hides RestrictedItem, and
             ' closes the form only when a new record is being created.
             If (Not MainMenuHelper.IsFeatureAllowed(238, CallerVerifier.GetString2(-1144247524))) Then
-                RestrictedItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                SeventhBarButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                 If (_isNewRecord) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + "238" + " - " + AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     _isForceClosed = True
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class FilterForm
         Try
             ' VB converts True to -1 and False to 0, and the integer is cast directly to the enum
             ' value.
-            NewModeItem.Visibility = CType(CInt(Not _isNewRecord), DevExpress.XtraBars.BarItemVisibility)
+            SixthBarButton.Visibility = CType(CInt(Not _isNewRecord), DevExpress.XtraBars.BarItemVisibility)
             SecondaryBar.Visible = IIf(_isNewRecord, False, True)
 
             ' The grid buttons and counters are hidden only when neither a grid control nor a grid
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class FilterForm
             CodeTextEdit.Text = String.Empty
 
             CategoryLookUp.EditValue = DBNull.Value
-            GroupLookUp.EditValue = DBNull.Value
+            TypeLookUp.EditValue = DBNull.Value
             StatusLookUp.EditValue = DBNull.Value
             CategoryLookUp2.EditValue = DBNull.Value
             ItemSearch.EditValue = DBNull.Value
@@ -288,8 +288,8 @@ Partial Public NotInheritable Class FilterForm
             CategoryLookUp2.Tag = CallerVerifier.GetString2(-1144844378) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144588469), String.Empty, False) & CallerVerifier.GetString2(-1144844509)
             GridHelper.BindLookUpFromFile(CategoryLookUp2, CStr(CategoryLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144228702), String.Empty, False, 12)
 
-            GroupLookUp.Tag = CallerVerifier.GetString2(-1144844526) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144609794), String.Empty, False) & CallerVerifier.GetString2(-1144844107)
-            GridHelper.BindLookUpFromFile(GroupLookUp, CStr(GroupLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144884032), String.Empty, False, 12)
+            TypeLookUp.Tag = CallerVerifier.GetString2(-1144844526) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144609794), String.Empty, False) & CallerVerifier.GetString2(-1144844107)
+            GridHelper.BindLookUpFromFile(TypeLookUp, CStr(TypeLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144884032), String.Empty, False, 12)
 
             StatusLookUp.Tag = CallerVerifier.GetString2(-1144844190) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144609874), String.Empty, False) & CallerVerifier.GetString2(-1144844257)
             GridHelper.BindLookUpFromFile(StatusLookUp, CStr(StatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144845197), String.Empty, False, 12)

@@ -149,7 +149,7 @@ Partial Public NotInheritable Class MainForm
 
                             Dim RecordUid As String = CallerVerifier.GetString2(-1142742988) + ApiResult.Data(0).uid
 
-                            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144062882) + AppHelper.EscapeQuotes(ApiResult.Data(0).mark) + CallerVerifier.GetString2(-1144099657) + AppHelper.EscapeQuotes(ApiResult.Data(0).uid) + CallerVerifier.GetString2(-1144064317) + AppHelper.EscapeQuotes(RecordUid) + CallerVerifier.GetString2(-1144064303) + AppHelper.EscapeQuotes(SixthTextBox.Text) + CallerVerifier.GetString2(-1144062958) + AppHelper.EscapeQuotes(ApiResult.Data(0).authentication_code) + CallerVerifier.GetString2(-1144062467) + AppHelper.EscapeQuotes(ExtraInfoTextBox.Text) + CallerVerifier.GetString2(-1144064406) + _fileNames(0)
+                            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144062882) + AppHelper.EscapeQuotes(ApiResult.Data(0).mark) + CallerVerifier.GetString2(-1144099657) + AppHelper.EscapeQuotes(ApiResult.Data(0).uid) + CallerVerifier.GetString2(-1144064317) + AppHelper.EscapeQuotes(RecordUid) + CallerVerifier.GetString2(-1144064303) + AppHelper.EscapeQuotes(SixthTextBox.Text) + CallerVerifier.GetString2(-1144062958) + AppHelper.EscapeQuotes(ApiResult.Data(0).authentication_code) + CallerVerifier.GetString2(-1144062467) + AppHelper.EscapeQuotes(SeventhTextBox.Text) + CallerVerifier.GetString2(-1144064406) + _fileNames(0)
 
                             Dim ErrorCode As Integer = 0
 

@@ -73,7 +73,7 @@ Partial Public NotInheritable Class MainForm
                         GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1143518128), 5000)
                         Exit For
                     End If
-                    If rbatchV1.Checked Then
+                    If OptionCheckFour.Checked Then
                         paid = Await DataImporter.RunFormAsync(Me, isMulti, CInt(_fileNames(x)), 0, OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, cbxTax, 2, FourthMemo)
                     Else
                         paid = Await DataImporter.RunFormWithOptionsAsync(Me, isMulti, CInt(_fileNames(x)), OptionCheckOne.Checked, False, FirstMemo, ThirdMemo, Not OptionCheckTwo.Checked, cbxTax, 2, FourthMemo, OptionCheckSix.Checked, False, CInt(GetGroupLookup().EditValue))

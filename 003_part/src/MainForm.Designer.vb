@@ -47,7 +47,7 @@ Partial Public NotInheritable Class MainForm
         Me.GetDetailsLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NinthButton = New DevExpress.XtraEditors.SimpleButton()
         Me.FourthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.SecondTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.StatusTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.OptionsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.GetAttachmentsLabel = New DevExpress.XtraEditors.LabelControl()
         Me.OptionCheckSix = New DevExpress.XtraEditors.CheckEdit()
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class MainForm
         Me.MainTabControl.SuspendLayout()
         Me.FirstTabPage.SuspendLayout()
         CType(Me.GetGroupLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SecondTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.StatusTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.OptionsGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.OptionsGroup.SuspendLayout()
         CType(Me.OptionCheckSix.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class MainForm
         Me.FirstTabPage.Controls.Add(Me.GetDetailsLabel)
         Me.FirstTabPage.Controls.Add(Me.NinthButton)
         Me.FirstTabPage.Controls.Add(Me.FourthButton)
-        Me.FirstTabPage.Controls.Add(Me.SecondTextBox)
+        Me.FirstTabPage.Controls.Add(Me.StatusTextBox)
         Me.FirstTabPage.Controls.Add(Me.OptionsGroup)
         Me.FirstTabPage.Controls.Add(Me.MainProgressBar)
         Me.FirstTabPage.Controls.Add(Me.MainGrid)
@@ -247,11 +247,11 @@ Partial Public NotInheritable Class MainForm
         '
         'SecondTextBox
         '
-        Me.SecondTextBox.Location = New System.Drawing.Point(426, 512)
-        Me.SecondTextBox.Name = "SecondTextBox"
-        Me.SecondTextBox.Size = New System.Drawing.Size(51, 20)
-        Me.SecondTextBox.TabIndex = 614
-        Me.SecondTextBox.Visible = False
+        Me.StatusTextBox.Location = New System.Drawing.Point(426, 512)
+        Me.StatusTextBox.Name = "SecondTextBox"
+        Me.StatusTextBox.Size = New System.Drawing.Size(51, 20)
+        Me.StatusTextBox.TabIndex = 614
+        Me.StatusTextBox.Visible = False
         '
         'OptionsGroup
         '
@@ -994,7 +994,7 @@ Partial Public NotInheritable Class MainForm
         Me.FirstTabPage.ResumeLayout(False)
         Me.FirstTabPage.PerformLayout()
         CType(Me.GetGroupLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SecondTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.StatusTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OptionsGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.OptionsGroup.ResumeLayout(False)
         Me.OptionsGroup.PerformLayout()

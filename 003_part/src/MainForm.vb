@@ -19,7 +19,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents FirstTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents FourthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents StatusTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents EleventhLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SeventhTextBox As DevExpress.XtraEditors.TextEdit

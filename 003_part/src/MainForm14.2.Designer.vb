@@ -39,7 +39,7 @@ Partial NotInheritable Class MainForm14
     Friend WithEvents OkButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SearchEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DescriptionEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SearchLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents OwnerLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl

@@ -58,7 +58,7 @@ Partial Public NotInheritable Class MainForm14
             ' The printer list is filled after the record values are loaded. The saved checkbox
             ' state is restored last.
             Dim printerNames As List(Of String) = AppHelper.GetPrinterNamesWithExtras(True, True)
-            Call GridHelper.FillComboBoxItems(PrinterCombo, printerNames, True, 12, False)
+            Call GridHelper.FillComboBoxItems(TypeCombo, printerNames, True, 12, False)
             LoadCheckedState()
         Catch ex As Exception
             ' Any exception during loading is shown as a 10-second (10000 ms) alert instead of
@@ -97,8 +97,8 @@ Partial Public NotInheritable Class MainForm14
             Dim filterValue As String = String.Empty
             ' An empty printer selection still writes an empty string, so the value is cleared
             ' rather than keeping an older printer.
-            If PrinterCombo.Text.Length > 0 Then
-                filterValue = CallerVerifier.GetString2(-1144325702) & PrinterCombo.Text & CallerVerifier.GetString2(-1144028248)
+            If TypeCombo.Text.Length > 0 Then
+                filterValue = CallerVerifier.GetString2(-1144325702) & TypeCombo.Text & CallerVerifier.GetString2(-1144028248)
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144132241), filterValue, RegistryValueKind.String)
             Else
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144132241), String.Empty, RegistryValueKind.String)
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class MainForm14
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117899), LimitEdit.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328379), ValueEdit.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117424), KeyEdit.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328619), FormatEdit.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328619), CodeEdit.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328642), ColorEdit.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328628), PriorityEdit.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328328), TagEdit.Text, RegistryValueKind.String)

@@ -250,20 +250,20 @@ Partial Public NotInheritable Class MainForm14
 
     Private Sub ApplyLabelTexts(sender As Object, e As EventArgs)
         GetTextBox18.Text = CallerVerifier.GetString2(-1144076785)
-        NoteLabel.Text = CallerVerifier.GetString2(-1144325011)
+        TitleLabel.Text = CallerVerifier.GetString2(-1144325011)
         GetTextBox38.Text = CallerVerifier.GetString2(-1144325039)
         GetTextBox40.Text = CallerVerifier.GetString2(-1144325104)
         GetTextBox32.Text = CallerVerifier.GetString2(-1144324651)
-        DetailLabel.Text = CallerVerifier.GetString2(-1144324714)
+        NameLabel.Text = CallerVerifier.GetString2(-1144324714)
     End Sub
 
     Private Sub ApplyAlternateLabelTexts(sender As Object, e As EventArgs)
         GetTextBox18.Text = CallerVerifier.GetString2(-1144324776)
-        NoteLabel.Text = CallerVerifier.GetString2(-1144324852)
+        TitleLabel.Text = CallerVerifier.GetString2(-1144324852)
         GetTextBox38.Text = CallerVerifier.GetString2(-1144324367)
         GetTextBox40.Text = CallerVerifier.GetString2(-1144324431)
         GetTextBox32.Text = CallerVerifier.GetString2(-1144324482)
-        DetailLabel.Text = CallerVerifier.GetString2(-1144324552)
+        NameLabel.Text = CallerVerifier.GetString2(-1144324552)
     End Sub
 
     Private Sub ExportCurrentPage(sender As Object, e As EventArgs)

@@ -19,7 +19,7 @@ Partial Public NotInheritable Class MainForm16
         ' The box and its caption are forced visible here, whatever the designer sets and even
         ' when the title is empty.
         SearchTextBox.Visible = True
-        SearchCaptionLabel.Visible = True
+        SearchLabel.Visible = True
 
         _captionText = caption
         ' The caption shows in the filter box, not a label. Like the title, it replaces any

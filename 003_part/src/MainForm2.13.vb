@@ -22,42 +22,42 @@ Partial Public NotInheritable Class MainForm2
             Dim arabedel As Decimal = 0D, arabedel2 As Decimal = 0D
 
             AkikmaBirimFiyat = 0D
-            AkikmaBirimFiyat = AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144229648))), FormLauncher.RoundingDigits)
+            AkikmaBirimFiyat = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144229648))), FormLauncher.RoundingDigits)
 
 
             ' The rate is read at 8 digits in both directions; keep it equal to the one in
             ' RecalculateRow, or a round trip drifts.
-            asky = AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144125052))), 8)
+            asky = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
 
             ' A rate of -100 divides by zero here, and a -1144123361 value of 100 does the same
             ' below. The empty Catch then leaves the row unchanged.
-            arabedel = (AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits) / (1D + (asky / 100)))
+            arabedel = (AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits) / (1D + (asky / 100)))
             ' RecalculateRow adds this product after the percentage reduction, so it must come off
             ' before dividing by (1 - pct / 100).
             arabedel = arabedel - AkikmaBirimFiyat
 
-            arasonuc = (arabedel / (1D - (AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144123361))), FormLauncher.RoundingDigits) / 100D)))
+            arasonuc = (arabedel / (1D - (AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361))), FormLauncher.RoundingDigits) / 100D)))
 
-            BirimFiyat = AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits)
-            arabedel2 = AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits)
+            BirimFiyat = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits)
+            arabedel2 = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits)
 
 
             ' Only a column that is zero gets solved. When both are set, -1144126548 is kept and
             ' -1144212035 is recomputed from it.
             If arabedel2 <> 0 And BirimFiyat = 0 Then
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548)), Math.Round(arasonuc / arabedel2, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), Math.Round(arasonuc / arabedel2, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             ElseIf arabedel2 = 0 And BirimFiyat <> 0 Then
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(arasonuc / BirimFiyat, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(arasonuc / BirimFiyat, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             ElseIf arabedel2 <> 0 And BirimFiyat <> 0 Then
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(arasonuc / BirimFiyat, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(arasonuc / BirimFiyat, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             Else
                 ' With neither column set, -1144126548 is forced to 1 so that -1144212035 carries
                 ' the whole amount.
                 askn = True
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548)), 1)
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), 1)
                 ' If this cell holds DBNull, the conversion throws after -1144126548 has already
                 ' been set to 1.
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             End If
 
         Catch
@@ -75,21 +75,21 @@ Partial Public NotInheritable Class MainForm2
             yeniFiyat1 = 0D
             yeniFiyat2 = 0D
 
-            yeniFiyat = AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144010416))), FormLauncher.RoundingDigits)
-            yeniFiyat1 = AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits)
-            yeniFiyat2 = Math.Round(AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+            yeniFiyat = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144010416))), FormLauncher.RoundingDigits)
+            yeniFiyat1 = AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits)
+            yeniFiyat2 = Math.Round(AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
 
             If yeniFiyat2 <> 0 And yeniFiyat1 = 0 Then
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548)), Math.Round(yeniFiyat / yeniFiyat2, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), Math.Round(yeniFiyat / yeniFiyat2, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             ElseIf yeniFiyat2 = 0 And yeniFiyat1 <> 0 Then
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(yeniFiyat / yeniFiyat1, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(yeniFiyat / yeniFiyat1, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             ElseIf yeniFiyat2 <> 0 And yeniFiyat1 <> 0 Then
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(yeniFiyat / yeniFiyat1, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(yeniFiyat / yeniFiyat1, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             Else
                 ' This fallback reads -1144113078, not -1144010416.
                 askn = True
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548)), 1.0)
-                GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548)), 1.0)
+                GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             End If
         Catch
         Finally
@@ -107,24 +107,24 @@ Partial Public NotInheritable Class MainForm2
             Dim arabedel14 As Decimal = 0D
             Dim arabedel15 As Decimal = 0D
             Dim arabedel16 As Decimal = 0D
-            arabedel16 = Math.Round(AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144229648))), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
-            arabedel11 = Math.Round(AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
-            arabedel12 = Math.Round(arabedel11 * (AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144123361))), FormLauncher.RoundingDigits) / 100D), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            arabedel16 = Math.Round(AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144229648))), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            arabedel11 = Math.Round(AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144126548))), FormLauncher.RoundingDigits) * AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            arabedel12 = Math.Round(arabedel11 * (AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361))), FormLauncher.RoundingDigits) / 100D), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
             ' This is rounded to RoundingDigits while its neighbours use TaxPrecision, so the
             ' total equals the rounded base plus the rounded tax.
             arabedel13 = Math.Round((arabedel11 - arabedel12) + arabedel16, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-            arabedel14 = Math.Round(arabedel13 * (AppHelper.ParseRoundedDecimal(GridView2.GetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144125052))), 8) / 100D), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
+            arabedel14 = Math.Round(arabedel13 * (AppHelper.ParseRoundedDecimal(GridView1.GetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8) / 100D), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
             arabedel15 = Math.Round(arabedel13 + arabedel14, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
 
             ' askn is raised before every write here; keep that pairing when adding writes.
             askn = True
-            GridView2.SetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144010416)), Math.Round(arabedel11, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
+            GridView1.SetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144010416)), Math.Round(arabedel11, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
             askn = True
-            GridView2.SetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144122903)), Math.Round(arabedel12, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
+            GridView1.SetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144122903)), Math.Round(arabedel12, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
             askn = True
-            GridView2.SetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144110079)), arabedel14)
+            GridView1.SetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144110079)), arabedel14)
             askn = True
-            GridView2.SetRowCellValue(rowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144113078)), arabedel15)
+            GridView1.SetRowCellValue(rowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144113078)), arabedel15)
         Catch
         Finally
             ' Runs in Finally, so document totals refresh even when a row calculation throws.
@@ -133,14 +133,14 @@ Partial Public NotInheritable Class MainForm2
     End Sub
     Public Sub LoadTotals()
         Try
-            ProcessingState.PrimaryRecord.Divisor = GridHelper.SumGridColumnRounded(GridView2, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
-            ProcessingState.PrimaryRecord.Amount = GridHelper.SumGridColumnRounded(GridView2, CallerVerifier.GetString2(-1144122903), String.Empty, String.Empty, True)
-            Dim AraHesap As Decimal = GridHelper.SumGridColumnRounded(GridView2, CallerVerifier.GetString2(-1143014818), String.Empty, String.Empty, True)
+            ProcessingState.PrimaryRecord.Divisor = GridHelper.SumGridColumnRounded(GridView1, CallerVerifier.GetString2(-1144010416), String.Empty, String.Empty, True)
+            ProcessingState.PrimaryRecord.Amount = GridHelper.SumGridColumnRounded(GridView1, CallerVerifier.GetString2(-1144122903), String.Empty, String.Empty, True)
+            Dim AraHesap As Decimal = GridHelper.SumGridColumnRounded(GridView1, CallerVerifier.GetString2(-1143014818), String.Empty, String.Empty, True)
 
             ' Reads the columns RecalculateRow writes. For the example row with a zero -1143014818
             ' sum, 100 - 20 + 0 = 80, and with 14.40 tax bjvt becomes 94.40.
             ProcessingState.PrimaryRecord.bjvr = Math.Round(ProcessingState.PrimaryRecord.Divisor - ProcessingState.PrimaryRecord.Amount + AraHesap, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
-            ProcessingState.PrimaryRecord.bjvs = GridHelper.SumGridColumnRounded(GridView2, CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
+            ProcessingState.PrimaryRecord.bjvs = GridHelper.SumGridColumnRounded(GridView1, CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
 
             ProcessingState.PrimaryRecord.bjvt = Math.Round(ProcessingState.PrimaryRecord.bjvr + ProcessingState.PrimaryRecord.bjvs, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
             NameEdit.EditValue = ProcessingState.PrimaryRecord.bjvt
@@ -194,9 +194,9 @@ Partial Public NotInheritable Class MainForm2
                 ID = randomNo
                 ekle = False
 
-                For i As Integer = 0 To GridView2.DataRowCount - 1
-                    If Not AppHelper.IsNullOrEmptyValue(GridView2.GetRowCellValue(i, GridView2.Columns(CallerVerifier.GetString2(-1144101327)))) Then
-                        If GridView2.GetRowCellValue(i, GridView2.Columns(CallerVerifier.GetString2(-1144101327))) = ID Then
+                For i As Integer = 0 To GridView1.DataRowCount - 1
+                    If Not AppHelper.IsNullOrEmptyValue(GridView1.GetRowCellValue(i, GridView1.Columns(CallerVerifier.GetString2(-1144101327)))) Then
+                        If GridView1.GetRowCellValue(i, GridView1.Columns(CallerVerifier.GetString2(-1144101327))) = ID Then
                             ekle = True
                         End If
                     End If
@@ -216,40 +216,40 @@ Partial Public NotInheritable Class MainForm2
             askn = True
             ' The id is set first, before any default; every later write goes to the same focused
             ' row.
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144101327)), Me.GenerateUniqueId)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144101327)), Me.GenerateUniqueId)
             askn = True
             ' The -1144123361 column starts from DefaultAmount2, while the rate and -1144212035
             ' start at zero, so a fresh row totals 0 until edited.
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144123361)), DefaultAmount2)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), DefaultAmount2)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144212110)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144212110)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144746504)), Bradezo)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144746504)), Bradezo)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144506837)), DBNull.Value)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144506837)), DBNull.Value)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144745529)), CallerVerifier.GetString2(-1143014879))
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144745529)), CallerVerifier.GetString2(-1143014879))
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144746541)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144746541)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144745687)), False)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144745687)), False)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144746651)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144746651)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144745716)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144745716)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144746598)), 0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144746598)), 0)
 
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144745651)), 0.0)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144745651)), 0.0)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
             askn = True
-            GridView2.SetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
+            GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144075744) + ex.Message.ToString, 10000)
         End Try

@@ -31,11 +31,11 @@ Partial Public Class MainForm2
     End Sub
 
     Private Sub OnSelectAllClick(ByVal sender As Object, ByVal e As EventArgs)
-        ItemsGridView.SelectAll()
+        ItemsView.SelectAll()
     End Sub
 
     Private Sub OnClearSelectionClick(ByVal sender As Object, ByVal e As EventArgs)
-        ItemsGridView.ClearSelection()
+        ItemsView.ClearSelection()
 
     End Sub
 
@@ -239,7 +239,7 @@ Partial Public Class MainForm2
                 ProcessCurrentRow()
                 ' The code runs and leaves the queue only when the search narrows the grid to
                 ' exactly one row. Otherwise it stays at the head and is retried on the next tick.
-                If ItemsGridView.DataRowCount = 1 Then
+                If ItemsView.DataRowCount = 1 Then
 
                     RunProcess()
                     If _BarkodList.Count > 0 Then

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents TopSplit As DevExpress.XtraEditors.SplitContainerControl
     Friend WithEvents BottomSplit As DevExpress.XtraEditors.SplitContainerControl
     Friend WithEvents ItemsGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents ItemsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ItemsView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents HeaderPanel As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents FooterPanel As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents SideSplit As DevExpress.XtraEditors.SplitContainerControl
@@ -55,10 +55,10 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub ConfirmFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            If ItemsGridView.DataRowCount > 0 Then
+            If ItemsView.DataRowCount > 0 Then
                 ' Only an explicit Yes lets the close go ahead; No and Cancel both set e.Cancel.
                 ' The second button is the default, so pressing Enter keeps the form open.
-                If Not (XtraMessageBox.Show(String.Format(CallerVerifier.GetString2(-1143061688), ItemsGridView.DataRowCount), CallerVerifier.GetString2(-1143061315), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes) Then
+                If Not (XtraMessageBox.Show(String.Format(CallerVerifier.GetString2(-1143061688), ItemsView.DataRowCount), CallerVerifier.GetString2(-1143061315), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes) Then
                     e.Cancel = True
                 End If
             End If

@@ -227,7 +227,7 @@ Partial Public NotInheritable Class MainForm2
                 ' for the full name. The id used is the one read from SpecialFilterParam, or the
                 ' previous UserId if that element is missing.
                 CurrentUserName = SqlClauseBuilder.FindRowValue(TableLoader.UsersTable, "SoftwareUserFullNameCorrect", ProcessingState.SecondaryRecord.UserId)
-                UserNameButton.Text = CurrentUserName
+                ApplyButton.Text = CurrentUserName
                 '--- نام مشتری
                 Try
                     SecondReferenceId = AppHelper.ParseIntOrDefault(settingsRoot.Element("ReferenceParam2").Value)
@@ -828,8 +828,8 @@ Partial Public NotInheritable Class MainForm2
                     ' exists. And evaluates both sides, so a Nothing path throws; that exception,
                     ' and any failure in Image.FromFile, is swallowed here.
                     If ReportImagePath.Length > 0 And File.Exists(ReportImagePath) Then
-                        UserNameButton.Image = Image.FromFile(ReportImagePath)
-                        UserNameButton.ImageLocation = GroupByValue
+                        ApplyButton.Image = Image.FromFile(ReportImagePath)
+                        ApplyButton.ImageLocation = GroupByValue
                     End If
                 Catch
                 End Try

@@ -189,11 +189,11 @@ Partial Public NotInheritable Class MainForm2
     Private Sub RefreshFocusedRow()
         Try
 
-            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144745651)), ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110))))
-            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)), DefaultAmount)
-            ItemsGridView.SetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144745687)), True)
-            ItemsGridView.ClearSelection()
-            ItemsGridView.SelectRow(ItemsGridView.FocusedRowHandle)
+            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144745651)), ItemsView.GetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144212110))))
+            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144212110)), DefaultAmount)
+            ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144745687)), True)
+            ItemsView.ClearSelection()
+            ItemsView.SelectRow(ItemsView.FocusedRowHandle)
             ItemsGrid.Select()
 
         Catch
@@ -325,8 +325,8 @@ Partial Public NotInheritable Class MainForm2
             End If
             ' A new Font is created on each call, with HeaderFontSize for headers and LimitB for
             ' rows.
-            ItemsGridView.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), HeaderFontSize)
-            ItemsGridView.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), LimitB)
+            ItemsView.Appearance.HeaderPanel.Font = New Font(CallerVerifier.GetString2(-1144102588), HeaderFontSize)
+            ItemsView.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), LimitB)
             ' RenderGroupTiles gets Nothing for both sender and e here.
             If AutoSelectFirst And StartPanelMode <> 7 Then RenderGroupTiles(Nothing, Nothing)
         Catch ex As Exception

@@ -233,20 +233,20 @@ Partial Public NotInheritable Class MainForm2
             If countNo = -1 Then
                 ' Commits any cell still being edited, so the Bahan value read below is the one
                 ' the user just typed.
-                ItemsGridView.CloseEditor()
-                ItemsGridView.UpdateCurrentRow()
-                countNo = ItemsGridView.FocusedRowHandle
+                ItemsView.CloseEditor()
+                ItemsView.UpdateCurrentRow()
+                countNo = ItemsView.FocusedRowHandle
             End If
 
-            If Not AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(countNo, ItemsGridView.Columns("Bahan"))) Then
+            If Not AppHelper.IsNullOrEmptyValue(ItemsView.GetRowCellValue(countNo, ItemsView.Columns("Bahan"))) Then
 
-                Me.CachedText = "bahan " & DataAccess.BuildQualifiedPath("Bahan", "Penjualan") & " |" & Convert.ToString(ItemsGridView.GetRowCellValue(countNo, ItemsGridView.Columns("Bahan"))).Replace("'", "''") & "|"
+                Me.CachedText = "bahan " & DataAccess.BuildQualifiedPath("Bahan", "Penjualan") & " |" & Convert.ToString(ItemsView.GetRowCellValue(countNo, ItemsView.Columns("Bahan"))).Replace("'", "''") & "|"
                 ' The dialog opens only when the scalar count is positive. Zero, or an already
                 ' open "FormProductImg", leaves it closed.
                 If DataAccess2.ExecuteScalarInt(CachedText) > 0 Then
                     If FormLauncher.ActivateOwnedForm(Me, "FormProductImg") Then Return
 
-                    Dim fEdit = New ItemSelectionForm(ItemsGridView, TableLoader.CurrentTable)
+                    Dim fEdit = New ItemSelectionForm(ItemsView, TableLoader.CurrentTable)
 
                     Me.AddOwnedForm(fEdit)
                     fEdit.Show()
@@ -286,7 +286,7 @@ Partial Public NotInheritable Class MainForm2
             ElseIf e.KeyCode = Keys.F10 Then
                 OpenTextEditor(SearchEdit, SearchEdit.Text, 2, False)
             ElseIf e.KeyCode = Keys.C And e.Alt And e.Shift Then
-                GridHelper.SetColumnsVisibility(ItemsGridView, True, False, True)
+                GridHelper.SetColumnsVisibility(ItemsView, True, False, True)
             ElseIf e.KeyCode = Keys.F1 And e.Alt Then
                 OpenGroupingDialog()
 
@@ -326,13 +326,13 @@ Partial Public NotInheritable Class MainForm2
 
             If Not HasSelectedRows() Then Return
 
-            Dim checkedHandles = ItemsGridView.GetSelectedRows()
+            Dim checkedHandles = ItemsView.GetSelectedRows()
             Dim unCheckedHandles As New List(Of Integer)
             Dim checkedHandles2 As New List(Of Integer)
             For Each handel In checkedHandles
                 ' Rows are split only by whether KodeUnik is DBNull. An empty string counts as
                 ' coded.
-                If ItemsGridView.GetRowCellValue(handel, "KodeUnik") Is DBNull.Value Then
+                If ItemsView.GetRowCellValue(handel, "KodeUnik") Is DBNull.Value Then
                     unCheckedHandles.Add(handel)
                 Else
                     checkedHandles2.Add(handel)
@@ -351,7 +351,7 @@ Partial Public NotInheritable Class MainForm2
 
             If FormLauncher.ActivateOwnedForm(Me, "bbbbbbbbbbbbbbbbb") Then Return
 
-            Dim fnB = New StockAdjustmentForm(ItemsGridView, unCheckedHandles, checkedHandles2(0))
+            Dim fnB = New StockAdjustmentForm(ItemsView, unCheckedHandles, checkedHandles2(0))
             Me.AddOwnedForm(fnB)
             fnB.Show()
 
@@ -371,11 +371,11 @@ Partial Public NotInheritable Class MainForm2
             If Not HasSelectedRows() Then Return
 
 
-            Dim MutlSelection = ItemsGridView.GetSelectedRows()
+            Dim MutlSelection = ItemsView.GetSelectedRows()
             Dim MutlContent As New List(Of String)
 
             For Each handel In MutlSelection
-                MutlContent.Add(CStr(ItemsGridView.GetRowCellValue(handel, "ProductID")))
+                MutlContent.Add(CStr(ItemsView.GetRowCellValue(handel, "ProductID")))
             Next
 
             If FormLauncher.ActivateOwnedForm(Me, "anonymSuccess") Then Return
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class MainForm2
 
             DataAccess.BaseUrl = "Update " & DataAccess.BuildQualifiedPath("Product", "CategoryID") & " set to NULL"
 
-            Dim formDelete = New AllocationForm2(ItemsGridView, MutlContent, DataAccess.BaseUrl, 1)
+            Dim formDelete = New AllocationForm2(ItemsView, MutlContent, DataAccess.BaseUrl, 1)
             Me.AddOwnedForm(formDelete)
             formDelete.Show()
 
@@ -398,7 +398,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Function HasSelectedRows() As Boolean
         Try
-            If ItemsGridView.SelectedRowsCount = 0 Then
+            If ItemsView.SelectedRowsCount = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Silahkan tandai produknya"), TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 HasSelectedRows = False
                 Exit Function

@@ -352,10 +352,10 @@ Partial Public NotInheritable Class MainForm2
                 ' is then taken from SecondaryRecord and _description becomes the label.
                 If campaignId > 0 Then
                     ProcessingState.PrimaryRecord.CampaignId = campaignId
-                    CampaignLabel.Text = DataAccess2.ExecuteScalarString("CAMPANIE: " & CStr(ProcessingState.PrimaryRecord.CampaignId) & " '")
+                    NameLabel.Text = DataAccess2.ExecuteScalarString("CAMPANIE: " & CStr(ProcessingState.PrimaryRecord.CampaignId) & " '")
                 Else
                     ProcessingState.PrimaryRecord.CampaignId = ProcessingState.SecondaryRecord.CampaignId
-                    CampaignLabel.Text = _description
+                    NameLabel.Text = _description
                 End If
             End If
         Catch ex As Exception

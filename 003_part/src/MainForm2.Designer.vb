@@ -26,7 +26,7 @@ Partial Public NotInheritable Class MainForm2
         Me.MenuSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.DeleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.ItemsView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SearchEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FilterSplit = New DevExpress.XtraEditors.SplitContainerControl()
         Me.FilterPanel = New System.Windows.Forms.FlowLayoutPanel()
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class MainForm2
         CType(Me.CodeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.RowMenu.SuspendLayout()
-        CType(Me.ItemsGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ItemsView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SearchEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FilterSplit, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FilterSplit.Panel1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -322,14 +322,14 @@ Partial Public NotInheritable Class MainForm2
         Me.ItemsGrid.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.ItemsGrid.EmbeddedNavigator.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ItemsGrid.Location = New System.Drawing.Point(0, 48)
-        Me.ItemsGrid.MainView = Me.ItemsGridView
+        Me.ItemsGrid.MainView = Me.ItemsView
         Me.ItemsGrid.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ItemsGrid.Name = "GridControl1"
         Me.ItemsGrid.Size = New System.Drawing.Size(562, 337)
         Me.ItemsGrid.TabIndex = 15
         Me.ItemsGrid.TabStop = False
         Me.ItemsGrid.UseEmbeddedNavigator = True
-        Me.ItemsGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ItemsGridView})
+        Me.ItemsGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.ItemsView})
         ' 
         ' RowMenu
         ' 
@@ -366,29 +366,29 @@ Partial Public NotInheritable Class MainForm2
         ' 
         ' ItemsGridView
         ' 
-        Me.ItemsGridView.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CByte(161))
-        Me.ItemsGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.ItemsGridView.Appearance.GroupRow.Options.UseFont = True
-        Me.ItemsGridView.Appearance.GroupRow.Options.UseForeColor = True
-        Me.ItemsGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CByte(161))
-        Me.ItemsGridView.Appearance.HeaderPanel.Options.UseFont = True
-        Me.ItemsGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.ItemsGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.ItemsGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.ItemsGridView.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CByte(161))
-        Me.ItemsGridView.Appearance.Row.Options.UseFont = True
-        Me.ItemsGridView.ColumnPanelRowHeight = 37
-        Me.ItemsGridView.DetailHeight = 431
-        Me.ItemsGridView.GridControl = Me.ItemsGrid
-        Me.ItemsGridView.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
-        Me.ItemsGridView.IndicatorWidth = 31
-        Me.ItemsGridView.Name = "GridView1"
-        Me.ItemsGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
-        Me.ItemsGridView.OptionsNavigation.EnterMoveNextColumn = True
-        Me.ItemsGridView.OptionsSelection.MultiSelect = True
-        Me.ItemsGridView.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Bottom
-        Me.ItemsGridView.OptionsView.RowAutoHeight = True
-        Me.ItemsGridView.OptionsView.ShowGroupPanel = False
+        Me.ItemsView.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CByte(161))
+        Me.ItemsView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.ItemsView.Appearance.GroupRow.Options.UseFont = True
+        Me.ItemsView.Appearance.GroupRow.Options.UseForeColor = True
+        Me.ItemsView.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6F, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CByte(161))
+        Me.ItemsView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.ItemsView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.ItemsView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.ItemsView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.ItemsView.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CByte(161))
+        Me.ItemsView.Appearance.Row.Options.UseFont = True
+        Me.ItemsView.ColumnPanelRowHeight = 37
+        Me.ItemsView.DetailHeight = 431
+        Me.ItemsView.GridControl = Me.ItemsGrid
+        Me.ItemsView.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
+        Me.ItemsView.IndicatorWidth = 31
+        Me.ItemsView.Name = "GridView1"
+        Me.ItemsView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[True]
+        Me.ItemsView.OptionsNavigation.EnterMoveNextColumn = True
+        Me.ItemsView.OptionsSelection.MultiSelect = True
+        Me.ItemsView.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Bottom
+        Me.ItemsView.OptionsView.RowAutoHeight = True
+        Me.ItemsView.OptionsView.ShowGroupPanel = False
         ' 
         ' SearchEdit
         ' 
@@ -840,7 +840,7 @@ Partial Public NotInheritable Class MainForm2
         CType(Me.CodeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.RowMenu.ResumeLayout(False)
-        CType(Me.ItemsGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ItemsView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SearchEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FilterSplit.Panel1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FilterSplit.Panel1.ResumeLayout(False)

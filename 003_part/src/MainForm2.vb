@@ -34,9 +34,9 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents FlowLayoutPanel4 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents SplitContainerControl6 As DevExpress.XtraEditors.SplitContainerControl
     Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents TextEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents curmassedit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TileShowButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CodeSplit As DevExpress.XtraEditors.SplitContainerControl
     Friend WithEvents FlowLayoutPanel7 As System.Windows.Forms.FlowLayoutPanel
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents PictureEdit2 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents BarcodeTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ProcessButton As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
     ''' The debugger steps over this method when stepping through code.

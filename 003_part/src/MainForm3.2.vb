@@ -12,7 +12,7 @@ Partial Public NotInheritable Class MainForm3
     Friend WithEvents SecondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ThirdCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ThirdTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetThirdTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SecondButton As DevExpress.XtraEditors.SimpleButton
@@ -25,10 +25,10 @@ Partial Public NotInheritable Class MainForm3
     Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents TenthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ValueTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetStatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FirstLink As DevExpress.XtraEditors.HyperLinkEdit
     Friend WithEvents SecondLink As DevExpress.XtraEditors.HyperLinkEdit
-    Friend WithEvents TitleTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetValueTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FourthCheckBox As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents FifthCheckBox As DevExpress.XtraEditors.CheckEdit
 

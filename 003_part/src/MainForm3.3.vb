@@ -151,10 +151,10 @@ Partial Public NotInheritable Class MainForm3
                         CheckEdit6.Checked = True
                         TextEdit23.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     ElseIf reader.Item(CallerVerifier.GetString2(-1144335877)) = 64 Then
-                        CheckEdit8.Checked = True
+                        CheckEdit5.Checked = True
                         FirstTextBox.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     ElseIf reader.Item(CallerVerifier.GetString2(-1144335877)) = 128 Then
-                        CheckEdit9.Checked = True
+                        FirstCheckBox.Checked = True
                         TextEdit26.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     ElseIf reader.Item(CallerVerifier.GetString2(-1144335877)) = 256 Then
                         ThirdCheckBox.Checked = True

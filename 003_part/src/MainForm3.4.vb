@@ -86,9 +86,9 @@ Partial Public Class MainForm3
             GetTextEdit14().Visible = Not FormLauncher.IsEnabled
             GetTextEdit24().Visible = Not FormLauncher.IsEnabled
             GetTextEdit23().Visible = Not FormLauncher.IsEnabled
-            GetFirstTextBox().Visible = Not FormLauncher.IsEnabled
+            FirstTextBox().Visible = Not FormLauncher.IsEnabled
             GetTextEdit26().Visible = Not FormLauncher.IsEnabled
-            GetSecondTextBox().Visible = Not FormLauncher.IsEnabled
+            SecondTextBox().Visible = Not FormLauncher.IsEnabled
             GetThirdTextBox().Visible = Not FormLauncher.IsEnabled
             GetTextEdit19().Visible = Not FormLauncher.IsEnabled
             GetTextEdit21().Visible = Not FormLauncher.IsEnabled
@@ -112,7 +112,7 @@ Partial Public Class MainForm3
 
         ' The translated text is used as a format pattern with the lookup text as argument 0. A
         ' stray brace in the translation makes String.Format throw, and nothing here catches it.
-        GetMemoEdit1().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144333777)), GetLookUpEdit1().Text)
+        MemoEdit1().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144333777)), LookUpEdit1().Text)
 
     End Sub
 

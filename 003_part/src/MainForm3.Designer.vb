@@ -32,41 +32,41 @@ Partial Class MainForm3
         Dim ToolTipSeparatorItem3 As DevExpress.Utils.ToolTipSeparatorItem = New DevExpress.Utils.ToolTipSeparatorItem()
         Dim ToolTipItem8 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
-        Me.TitleTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetValueTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.SecondLink = New DevExpress.XtraEditors.HyperLinkEdit()
         Me.FirstLink = New DevExpress.XtraEditors.HyperLinkEdit()
         Me.LabelControl18 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl17 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl25 = New DevExpress.XtraEditors.LabelControl()
         Me.LookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.PictureEdit1 = New DevExpress.XtraEditors.PictureEdit()
-        Me.LabelControl16 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl24 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl23 = New DevExpress.XtraEditors.LabelControl()
         Me.MemoEdit1 = New DevExpress.XtraEditors.MemoEdit()
         Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl22 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit2 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl21 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit3 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit4 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl20 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit5 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit6 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl29 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit7 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl30 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit8 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetFirstLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit9 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl31 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit10 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetSecondLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit11 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl19 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit12 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl11 = New DevExpress.XtraEditors.LabelControl()
-        Me.LabelControl12 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl27 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl26 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEdit13 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl13 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLabelControl28 = New DevExpress.XtraEditors.LabelControl()
         Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
         Me.FirstButton = New DevExpress.XtraEditors.SimpleButton()
         Me.SecondButton = New DevExpress.XtraEditors.SimpleButton()
@@ -112,7 +112,7 @@ Partial Class MainForm3
         Me.LabelControl15 = New DevExpress.XtraEditors.LabelControl()
         Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
         Me.LabelControl19 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit19 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit20 = New DevExpress.XtraEditors.TextEdit()
         Me.PictureEdit2 = New DevExpress.XtraEditors.PictureEdit()
         Me.PictureEdit3 = New DevExpress.XtraEditors.PictureEdit()
         Me.PictureEdit4 = New DevExpress.XtraEditors.PictureEdit()
@@ -120,23 +120,23 @@ Partial Class MainForm3
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.LabelControl25 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit20 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit21 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit22 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit18 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit17 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit16 = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl26 = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl27 = New DevExpress.XtraEditors.LabelControl()
         Me.RadioGroup1 = New DevExpress.XtraEditors.RadioGroup()
         Me.TextEdit25 = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl30 = New DevExpress.XtraEditors.LabelControl()
-        Me.ThirdTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetThirdTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.HoursLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ValueTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetStatusLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FourthCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me.FifthCheckBox = New DevExpress.XtraEditors.CheckEdit()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
-        CType(Me.TitleTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetValueTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SecondLink.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FirstLink.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LookUpEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -177,7 +177,7 @@ Partial Class MainForm3
         CType(Me.CheckEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit19.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit20.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -185,12 +185,12 @@ Partial Class MainForm3
         Me.GroupControl3.SuspendLayout()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit20.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit21.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit22.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit18.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit17.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit16.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RadioGroup1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextEdit25.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ValueTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FourthCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FifthCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -198,41 +198,41 @@ Partial Class MainForm3
         '
         'GroupControl1
         '
-        Me.GroupControl1.Controls.Add(Me.TitleTextBox)
+        Me.GroupControl1.Controls.Add(Me.GetValueTextBox)
         Me.GroupControl1.Controls.Add(Me.SecondLink)
         Me.GroupControl1.Controls.Add(Me.FirstLink)
         Me.GroupControl1.Controls.Add(Me.LabelControl18)
-        Me.GroupControl1.Controls.Add(Me.LabelControl17)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl25)
         Me.GroupControl1.Controls.Add(Me.LookUpEdit1)
         Me.GroupControl1.Controls.Add(Me.PictureEdit1)
-        Me.GroupControl1.Controls.Add(Me.LabelControl16)
-        Me.GroupControl1.Controls.Add(Me.LabelControl1)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl24)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl23)
         Me.GroupControl1.Controls.Add(Me.MemoEdit1)
         Me.GroupControl1.Controls.Add(Me.TextEdit1)
-        Me.GroupControl1.Controls.Add(Me.LabelControl2)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl22)
         Me.GroupControl1.Controls.Add(Me.TextEdit2)
-        Me.GroupControl1.Controls.Add(Me.LabelControl3)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl21)
         Me.GroupControl1.Controls.Add(Me.TextEdit3)
         Me.GroupControl1.Controls.Add(Me.TextEdit4)
-        Me.GroupControl1.Controls.Add(Me.LabelControl4)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl20)
         Me.GroupControl1.Controls.Add(Me.TextEdit5)
         Me.GroupControl1.Controls.Add(Me.TextEdit6)
-        Me.GroupControl1.Controls.Add(Me.LabelControl5)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl29)
         Me.GroupControl1.Controls.Add(Me.TextEdit7)
-        Me.GroupControl1.Controls.Add(Me.LabelControl6)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl30)
         Me.GroupControl1.Controls.Add(Me.TextEdit8)
-        Me.GroupControl1.Controls.Add(Me.LabelControl7)
+        Me.GroupControl1.Controls.Add(Me.GetFirstLabel)
         Me.GroupControl1.Controls.Add(Me.TextEdit9)
-        Me.GroupControl1.Controls.Add(Me.LabelControl8)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl31)
         Me.GroupControl1.Controls.Add(Me.TextEdit10)
-        Me.GroupControl1.Controls.Add(Me.LabelControl9)
+        Me.GroupControl1.Controls.Add(Me.GetSecondLabel)
         Me.GroupControl1.Controls.Add(Me.TextEdit11)
-        Me.GroupControl1.Controls.Add(Me.LabelControl10)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl19)
         Me.GroupControl1.Controls.Add(Me.TextEdit12)
-        Me.GroupControl1.Controls.Add(Me.LabelControl11)
-        Me.GroupControl1.Controls.Add(Me.LabelControl12)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl27)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl26)
         Me.GroupControl1.Controls.Add(Me.TextEdit13)
-        Me.GroupControl1.Controls.Add(Me.LabelControl13)
+        Me.GroupControl1.Controls.Add(Me.GetLabelControl28)
         Me.GroupControl1.Location = New System.Drawing.Point(12, 32)
         Me.GroupControl1.Name = "GroupControl2"
         Me.GroupControl1.Size = New System.Drawing.Size(416, 591)
@@ -241,11 +241,11 @@ Partial Class MainForm3
         '
         'TitleTextBox
         '
-        Me.TitleTextBox.Location = New System.Drawing.Point(363, 58)
-        Me.TitleTextBox.Name = "AptBillIdTextEdit"
-        Me.TitleTextBox.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TitleTextBox.Size = New System.Drawing.Size(37, 20)
-        Me.TitleTextBox.TabIndex = 129
+        Me.GetValueTextBox.Location = New System.Drawing.Point(363, 58)
+        Me.GetValueTextBox.Name = "AptBillIdTextEdit"
+        Me.GetValueTextBox.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetValueTextBox.Size = New System.Drawing.Size(37, 20)
+        Me.GetValueTextBox.TabIndex = 129
         '
         'SecondLink
         '
@@ -282,12 +282,12 @@ Partial Class MainForm3
         '
         'LabelControl17
         '
-        Me.LabelControl17.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl17.Location = New System.Drawing.Point(14, 397)
-        Me.LabelControl17.Name = "LabelControl57"
-        Me.LabelControl17.Size = New System.Drawing.Size(98, 13)
-        Me.LabelControl17.TabIndex = 529
-        Me.LabelControl17.Text = "Nhân viên thực hiện"
+        Me.GetLabelControl25.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl25.Location = New System.Drawing.Point(14, 397)
+        Me.GetLabelControl25.Name = "LabelControl57"
+        Me.GetLabelControl25.Size = New System.Drawing.Size(98, 13)
+        Me.GetLabelControl25.TabIndex = 529
+        Me.GetLabelControl25.Text = "Nhân viên thực hiện"
         '
         'LookUpEdit1
         '
@@ -312,23 +312,23 @@ Partial Class MainForm3
         '
         'LabelControl16
         '
-        Me.LabelControl16.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl16.Location = New System.Drawing.Point(14, 422)
-        Me.LabelControl16.Name = "AptEndDateTimeEdit"
-        Me.LabelControl16.Size = New System.Drawing.Size(66, 13)
-        Me.LabelControl16.TabIndex = 521
-        Me.LabelControl16.Text = "Nội dung chi"
+        Me.GetLabelControl24.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl24.Location = New System.Drawing.Point(14, 422)
+        Me.GetLabelControl24.Name = "AptEndDateTimeEdit"
+        Me.GetLabelControl24.Size = New System.Drawing.Size(66, 13)
+        Me.GetLabelControl24.TabIndex = 521
+        Me.GetLabelControl24.Text = "Nội dung chi"
         '
         'LabelControl1
         '
-        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl1.Appearance.Options.UseFont = True
-        Me.LabelControl1.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl1.Location = New System.Drawing.Point(14, 321)
-        Me.LabelControl1.Name = "LabelControl40"
-        Me.LabelControl1.Size = New System.Drawing.Size(65, 13)
-        Me.LabelControl1.TabIndex = 152
-        Me.LabelControl1.Text = "Địa chỉ KHách"
+        Me.GetLabelControl23.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl23.Appearance.Options.UseFont = True
+        Me.GetLabelControl23.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl23.Location = New System.Drawing.Point(14, 321)
+        Me.GetLabelControl23.Name = "LabelControl40"
+        Me.GetLabelControl23.Size = New System.Drawing.Size(65, 13)
+        Me.GetLabelControl23.TabIndex = 152
+        Me.GetLabelControl23.Text = "Địa chỉ KHách"
         '
         'MemoEdit1
         '
@@ -347,14 +347,14 @@ Partial Class MainForm3
         '
         'LabelControl2
         '
-        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl2.Appearance.Options.UseFont = True
-        Me.LabelControl2.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl2.Location = New System.Drawing.Point(14, 295)
-        Me.LabelControl2.Name = "AptStartTimeTextEdit"
-        Me.LabelControl2.Size = New System.Drawing.Size(76, 13)
-        Me.LabelControl2.TabIndex = 151
-        Me.LabelControl2.Text = "Giờ dự kiến bắt đầu"
+        Me.GetLabelControl22.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl22.Appearance.Options.UseFont = True
+        Me.GetLabelControl22.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl22.Location = New System.Drawing.Point(14, 295)
+        Me.GetLabelControl22.Name = "AptStartTimeTextEdit"
+        Me.GetLabelControl22.Size = New System.Drawing.Size(76, 13)
+        Me.GetLabelControl22.TabIndex = 151
+        Me.GetLabelControl22.Text = "Giờ dự kiến bắt đầu"
         '
         'TextEdit2
         '
@@ -366,14 +366,14 @@ Partial Class MainForm3
         '
         'LabelControl3
         '
-        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl3.Appearance.Options.UseFont = True
-        Me.LabelControl3.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl3.Location = New System.Drawing.Point(14, 269)
-        Me.LabelControl3.Name = "AptEndTimeTextEdit"
-        Me.LabelControl3.Size = New System.Drawing.Size(87, 13)
-        Me.LabelControl3.TabIndex = 150
-        Me.LabelControl3.Text = "Ngày dự kiến kết"
+        Me.GetLabelControl21.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl21.Appearance.Options.UseFont = True
+        Me.GetLabelControl21.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl21.Location = New System.Drawing.Point(14, 269)
+        Me.GetLabelControl21.Name = "AptEndTimeTextEdit"
+        Me.GetLabelControl21.Size = New System.Drawing.Size(87, 13)
+        Me.GetLabelControl21.TabIndex = 150
+        Me.GetLabelControl21.Text = "Ngày dự kiến kết"
         '
         'TextEdit3
         '
@@ -393,14 +393,14 @@ Partial Class MainForm3
         '
         'LabelControl4
         '
-        Me.LabelControl4.Appearance.ForeColor = System.Drawing.Color.Red
-        Me.LabelControl4.Appearance.Options.UseForeColor = True
-        Me.LabelControl4.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl4.Location = New System.Drawing.Point(14, 347)
-        Me.LabelControl4.Name = "AptReminderInfoLabel"
-        Me.LabelControl4.Size = New System.Drawing.Size(24, 13)
-        Me.LabelControl4.TabIndex = 149
-        Me.LabelControl4.Text = "Địa chỉ"
+        Me.GetLabelControl20.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.GetLabelControl20.Appearance.Options.UseForeColor = True
+        Me.GetLabelControl20.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl20.Location = New System.Drawing.Point(14, 347)
+        Me.GetLabelControl20.Name = "AptReminderInfoLabel"
+        Me.GetLabelControl20.Size = New System.Drawing.Size(24, 13)
+        Me.GetLabelControl20.TabIndex = 149
+        Me.GetLabelControl20.Text = "Địa chỉ"
         '
         'TextEdit5
         '
@@ -420,14 +420,14 @@ Partial Class MainForm3
         '
         'LabelControl5
         '
-        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl5.Appearance.Options.UseFont = True
-        Me.LabelControl5.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl5.Location = New System.Drawing.Point(14, 243)
-        Me.LabelControl5.Name = "CreatedDateTextEdit"
-        Me.LabelControl5.Size = New System.Drawing.Size(21, 13)
-        Me.LabelControl5.TabIndex = 144
-        Me.LabelControl5.Text = "Giá /h"
+        Me.GetLabelControl29.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl29.Appearance.Options.UseFont = True
+        Me.GetLabelControl29.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl29.Location = New System.Drawing.Point(14, 243)
+        Me.GetLabelControl29.Name = "CreatedDateTextEdit"
+        Me.GetLabelControl29.Size = New System.Drawing.Size(21, 13)
+        Me.GetLabelControl29.TabIndex = 144
+        Me.GetLabelControl29.Text = "Giá /h"
         '
         'TextEdit7
         '
@@ -439,14 +439,14 @@ Partial Class MainForm3
         '
         'LabelControl6
         '
-        Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl6.Appearance.Options.UseFont = True
-        Me.LabelControl6.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl6.Location = New System.Drawing.Point(14, 217)
-        Me.LabelControl6.Name = "MaterialIdTextEdit"
-        Me.LabelControl6.Size = New System.Drawing.Size(73, 13)
-        Me.LabelControl6.TabIndex = 143
-        Me.LabelControl6.Text = "SL dự kiến /h"
+        Me.GetLabelControl30.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl30.Appearance.Options.UseFont = True
+        Me.GetLabelControl30.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl30.Location = New System.Drawing.Point(14, 217)
+        Me.GetLabelControl30.Name = "MaterialIdTextEdit"
+        Me.GetLabelControl30.Size = New System.Drawing.Size(73, 13)
+        Me.GetLabelControl30.TabIndex = 143
+        Me.GetLabelControl30.Text = "SL dự kiến /h"
         '
         'TextEdit8
         '
@@ -464,14 +464,14 @@ Partial Class MainForm3
         '
         'LabelControl7
         '
-        Me.LabelControl7.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl7.Appearance.Options.UseFont = True
-        Me.LabelControl7.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl7.Location = New System.Drawing.Point(14, 191)
-        Me.LabelControl7.Name = "CreatedStaffIdLookUpEdit"
-        Me.LabelControl7.Size = New System.Drawing.Size(23, 13)
-        Me.LabelControl7.TabIndex = 142
-        Me.LabelControl7.Text = "Mặt hàng"
+        Me.GetFirstLabel.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetFirstLabel.Appearance.Options.UseFont = True
+        Me.GetFirstLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetFirstLabel.Location = New System.Drawing.Point(14, 191)
+        Me.GetFirstLabel.Name = "CreatedStaffIdLookUpEdit"
+        Me.GetFirstLabel.Size = New System.Drawing.Size(23, 13)
+        Me.GetFirstLabel.TabIndex = 142
+        Me.GetFirstLabel.Text = "Mặt hàng"
         '
         'TextEdit9
         '
@@ -483,14 +483,14 @@ Partial Class MainForm3
         '
         'LabelControl8
         '
-        Me.LabelControl8.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl8.Appearance.Options.UseFont = True
-        Me.LabelControl8.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl8.Location = New System.Drawing.Point(14, 165)
-        Me.LabelControl8.Name = "LabelControl8"
-        Me.LabelControl8.Size = New System.Drawing.Size(30, 13)
-        Me.LabelControl8.TabIndex = 141
-        Me.LabelControl8.Text = ""
+        Me.GetLabelControl31.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl31.Appearance.Options.UseFont = True
+        Me.GetLabelControl31.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl31.Location = New System.Drawing.Point(14, 165)
+        Me.GetLabelControl31.Name = "LabelControl8"
+        Me.GetLabelControl31.Size = New System.Drawing.Size(30, 13)
+        Me.GetLabelControl31.TabIndex = 141
+        Me.GetLabelControl31.Text = ""
         '
         'TextEdit10
         '
@@ -502,14 +502,14 @@ Partial Class MainForm3
         '
         'LabelControl9
         '
-        Me.LabelControl9.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl9.Appearance.Options.UseFont = True
-        Me.LabelControl9.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl9.Location = New System.Drawing.Point(14, 113)
-        Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Size = New System.Drawing.Size(29, 13)
-        Me.LabelControl9.TabIndex = 140
-        Me.LabelControl9.Text = ""
+        Me.GetSecondLabel.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetSecondLabel.Appearance.Options.UseFont = True
+        Me.GetSecondLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetSecondLabel.Location = New System.Drawing.Point(14, 113)
+        Me.GetSecondLabel.Name = "LabelControl9"
+        Me.GetSecondLabel.Size = New System.Drawing.Size(29, 13)
+        Me.GetSecondLabel.TabIndex = 140
+        Me.GetSecondLabel.Text = ""
         '
         'TextEdit11
         '
@@ -521,14 +521,14 @@ Partial Class MainForm3
         '
         'LabelControl10
         '
-        Me.LabelControl10.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl10.Appearance.Options.UseFont = True
-        Me.LabelControl10.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl10.Location = New System.Drawing.Point(14, 139)
-        Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Size = New System.Drawing.Size(61, 13)
-        Me.LabelControl10.TabIndex = 139
-        Me.LabelControl10.Text = ""
+        Me.GetLabelControl19.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl19.Appearance.Options.UseFont = True
+        Me.GetLabelControl19.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl19.Location = New System.Drawing.Point(14, 139)
+        Me.GetLabelControl19.Name = "LabelControl10"
+        Me.GetLabelControl19.Size = New System.Drawing.Size(61, 13)
+        Me.GetLabelControl19.TabIndex = 139
+        Me.GetLabelControl19.Text = ""
         '
         'TextEdit12
         '
@@ -540,25 +540,25 @@ Partial Class MainForm3
         '
         'LabelControl11
         '
-        Me.LabelControl11.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl11.Appearance.Options.UseFont = True
-        Me.LabelControl11.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl11.Location = New System.Drawing.Point(14, 61)
-        Me.LabelControl11.Name = "LabelControl11"
-        Me.LabelControl11.Size = New System.Drawing.Size(59, 13)
-        Me.LabelControl11.TabIndex = 138
-        Me.LabelControl11.Text = ""
+        Me.GetLabelControl27.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl27.Appearance.Options.UseFont = True
+        Me.GetLabelControl27.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl27.Location = New System.Drawing.Point(14, 61)
+        Me.GetLabelControl27.Name = "LabelControl11"
+        Me.GetLabelControl27.Size = New System.Drawing.Size(59, 13)
+        Me.GetLabelControl27.TabIndex = 138
+        Me.GetLabelControl27.Text = ""
         '
         'LabelControl12
         '
-        Me.LabelControl12.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.LabelControl12.Appearance.Options.UseFont = True
-        Me.LabelControl12.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl12.Location = New System.Drawing.Point(14, 87)
-        Me.LabelControl12.Name = "LabelControl12"
-        Me.LabelControl12.Size = New System.Drawing.Size(44, 13)
-        Me.LabelControl12.TabIndex = 135
-        Me.LabelControl12.Text = ""
+        Me.GetLabelControl26.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLabelControl26.Appearance.Options.UseFont = True
+        Me.GetLabelControl26.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl26.Location = New System.Drawing.Point(14, 87)
+        Me.GetLabelControl26.Name = "LabelControl12"
+        Me.GetLabelControl26.Size = New System.Drawing.Size(44, 13)
+        Me.GetLabelControl26.TabIndex = 135
+        Me.GetLabelControl26.Text = ""
         '
         'TextEdit13
         '
@@ -571,14 +571,14 @@ Partial Class MainForm3
         '
         'LabelControl13
         '
-        Me.LabelControl13.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.LabelControl13.Appearance.Options.UseFont = True
-        Me.LabelControl13.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.LabelControl13.Location = New System.Drawing.Point(14, 36)
-        Me.LabelControl13.Name = "LabelControl13"
-        Me.LabelControl13.Size = New System.Drawing.Size(93, 13)
-        Me.LabelControl13.TabIndex = 131
-        Me.LabelControl13.Text = ""
+        Me.GetLabelControl28.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GetLabelControl28.Appearance.Options.UseFont = True
+        Me.GetLabelControl28.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetLabelControl28.Location = New System.Drawing.Point(14, 36)
+        Me.GetLabelControl28.Name = "LabelControl13"
+        Me.GetLabelControl28.Size = New System.Drawing.Size(93, 13)
+        Me.GetLabelControl28.TabIndex = 131
+        Me.GetLabelControl28.Text = ""
         '
         'GroupControl2
         '
@@ -1234,26 +1234,26 @@ Partial Class MainForm3
         '
         'TextEdit19
         '
-        Me.TextEdit19.EditValue = "Nhập số điện thoại"
-        Me.TextEdit19.Location = New System.Drawing.Point(644, 270)
-        Me.TextEdit19.Name = "TextEdit5"
-        Me.TextEdit19.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextEdit19.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit19.Properties.Appearance.ForeColor = System.Drawing.Color.Black
-        Me.TextEdit19.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit19.Properties.Appearance.Options.UseForeColor = True
-        Me.TextEdit19.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit19.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit19.Properties.Mask.BeepOnError = True
-        Me.TextEdit19.Properties.Mask.EditMask = "n0"
-        Me.TextEdit19.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit19.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEdit19.Properties.NullText = " "
-        Me.TextEdit19.Properties.ReadOnly = True
-        Me.TextEdit19.Properties.ValidateOnEnterKey = True
-        Me.TextEdit19.Size = New System.Drawing.Size(80, 22)
-        Me.TextEdit19.TabIndex = 103
-        Me.TextEdit19.Visible = False
+        Me.GetTextEdit20.EditValue = "Nhập số điện thoại"
+        Me.GetTextEdit20.Location = New System.Drawing.Point(644, 270)
+        Me.GetTextEdit20.Name = "TextEdit5"
+        Me.GetTextEdit20.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextEdit20.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit20.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.GetTextEdit20.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit20.Properties.Appearance.Options.UseForeColor = True
+        Me.GetTextEdit20.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit20.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit20.Properties.Mask.BeepOnError = True
+        Me.GetTextEdit20.Properties.Mask.EditMask = "n0"
+        Me.GetTextEdit20.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit20.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextEdit20.Properties.NullText = " "
+        Me.GetTextEdit20.Properties.ReadOnly = True
+        Me.GetTextEdit20.Properties.ValidateOnEnterKey = True
+        Me.GetTextEdit20.Size = New System.Drawing.Size(80, 22)
+        Me.GetTextEdit20.TabIndex = 103
+        Me.GetTextEdit20.Visible = False
         '
         'PictureEdit2
         '
@@ -1355,58 +1355,58 @@ Partial Class MainForm3
         '
         'TextEdit20
         '
-        Me.TextEdit20.Location = New System.Drawing.Point(454, 298)
-        Me.TextEdit20.Name = "TextEdit61"
-        Me.TextEdit20.Properties.MaxLength = 8
-        Me.TextEdit20.Size = New System.Drawing.Size(92, 20)
-        Me.TextEdit20.TabIndex = 531
-        Me.TextEdit20.Visible = False
+        Me.GetTextEdit18.Location = New System.Drawing.Point(454, 298)
+        Me.GetTextEdit18.Name = "TextEdit61"
+        Me.GetTextEdit18.Properties.MaxLength = 8
+        Me.GetTextEdit18.Size = New System.Drawing.Size(92, 20)
+        Me.GetTextEdit18.TabIndex = 531
+        Me.GetTextEdit18.Visible = False
         '
         'TextEdit21
         '
-        Me.TextEdit21.EditValue = "Nhập số điện thoại"
-        Me.TextEdit21.Location = New System.Drawing.Point(644, 298)
-        Me.TextEdit21.Name = "TextEdit678"
-        Me.TextEdit21.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextEdit21.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit21.Properties.Appearance.ForeColor = System.Drawing.Color.Red
-        Me.TextEdit21.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit21.Properties.Appearance.Options.UseForeColor = True
-        Me.TextEdit21.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit21.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit21.Properties.Mask.BeepOnError = True
-        Me.TextEdit21.Properties.Mask.EditMask = "n0"
-        Me.TextEdit21.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit21.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEdit21.Properties.NullText = " "
-        Me.TextEdit21.Properties.ReadOnly = True
-        Me.TextEdit21.Properties.ValidateOnEnterKey = True
-        Me.TextEdit21.Size = New System.Drawing.Size(80, 22)
-        Me.TextEdit21.TabIndex = 536
-        Me.TextEdit21.Visible = False
+        Me.GetTextEdit17.EditValue = "Nhập số điện thoại"
+        Me.GetTextEdit17.Location = New System.Drawing.Point(644, 298)
+        Me.GetTextEdit17.Name = "TextEdit678"
+        Me.GetTextEdit17.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextEdit17.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit17.Properties.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.GetTextEdit17.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit17.Properties.Appearance.Options.UseForeColor = True
+        Me.GetTextEdit17.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit17.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit17.Properties.Mask.BeepOnError = True
+        Me.GetTextEdit17.Properties.Mask.EditMask = "n0"
+        Me.GetTextEdit17.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit17.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextEdit17.Properties.NullText = " "
+        Me.GetTextEdit17.Properties.ReadOnly = True
+        Me.GetTextEdit17.Properties.ValidateOnEnterKey = True
+        Me.GetTextEdit17.Size = New System.Drawing.Size(80, 22)
+        Me.GetTextEdit17.TabIndex = 536
+        Me.GetTextEdit17.Visible = False
         '
         'TextEdit22
         '
-        Me.TextEdit22.EditValue = "Nhập số điện thoại"
-        Me.TextEdit22.Location = New System.Drawing.Point(644, 382)
-        Me.TextEdit22.Name = "TextEdit345"
-        Me.TextEdit22.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TextEdit22.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit22.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
-        Me.TextEdit22.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit22.Properties.Appearance.Options.UseForeColor = True
-        Me.TextEdit22.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit22.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit22.Properties.Mask.BeepOnError = True
-        Me.TextEdit22.Properties.Mask.EditMask = "n0"
-        Me.TextEdit22.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit22.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEdit22.Properties.NullText = " "
-        Me.TextEdit22.Properties.ReadOnly = True
-        Me.TextEdit22.Properties.ValidateOnEnterKey = True
-        Me.TextEdit22.Size = New System.Drawing.Size(80, 22)
-        Me.TextEdit22.TabIndex = 537
-        Me.TextEdit22.Visible = False
+        Me.GetTextEdit16.EditValue = "Nhập số điện thoại"
+        Me.GetTextEdit16.Location = New System.Drawing.Point(644, 382)
+        Me.GetTextEdit16.Name = "TextEdit345"
+        Me.GetTextEdit16.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTextEdit16.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit16.Properties.Appearance.ForeColor = System.Drawing.Color.Blue
+        Me.GetTextEdit16.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit16.Properties.Appearance.Options.UseForeColor = True
+        Me.GetTextEdit16.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit16.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit16.Properties.Mask.BeepOnError = True
+        Me.GetTextEdit16.Properties.Mask.EditMask = "n0"
+        Me.GetTextEdit16.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit16.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetTextEdit16.Properties.NullText = " "
+        Me.GetTextEdit16.Properties.ReadOnly = True
+        Me.GetTextEdit16.Properties.ValidateOnEnterKey = True
+        Me.GetTextEdit16.Size = New System.Drawing.Size(80, 22)
+        Me.GetTextEdit16.TabIndex = 537
+        Me.GetTextEdit16.Visible = False
         '
         'LabelControl26
         '
@@ -1466,26 +1466,26 @@ Partial Class MainForm3
         '
         'ThirdTextBox
         '
-        Me.ThirdTextBox.EditValue = "Nhập số điện thoại"
-        Me.ThirdTextBox.Location = New System.Drawing.Point(644, 326)
-        Me.ThirdTextBox.Name = "AptReminderInfoTextEdit2"
-        Me.ThirdTextBox.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.ThirdTextBox.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.ThirdTextBox.Properties.Appearance.ForeColor = System.Drawing.Color.Black
-        Me.ThirdTextBox.Properties.Appearance.Options.UseFont = True
-        Me.ThirdTextBox.Properties.Appearance.Options.UseForeColor = True
-        Me.ThirdTextBox.Properties.Appearance.Options.UseTextOptions = True
-        Me.ThirdTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.ThirdTextBox.Properties.Mask.BeepOnError = True
-        Me.ThirdTextBox.Properties.Mask.EditMask = "n0"
-        Me.ThirdTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.ThirdTextBox.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.ThirdTextBox.Properties.NullText = " "
-        Me.ThirdTextBox.Properties.ReadOnly = True
-        Me.ThirdTextBox.Properties.ValidateOnEnterKey = True
-        Me.ThirdTextBox.Size = New System.Drawing.Size(80, 22)
-        Me.ThirdTextBox.TabIndex = 549
-        Me.ThirdTextBox.Visible = False
+        Me.GetThirdTextBox.EditValue = "Nhập số điện thoại"
+        Me.GetThirdTextBox.Location = New System.Drawing.Point(644, 326)
+        Me.GetThirdTextBox.Name = "AptReminderInfoTextEdit2"
+        Me.GetThirdTextBox.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetThirdTextBox.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetThirdTextBox.Properties.Appearance.ForeColor = System.Drawing.Color.Black
+        Me.GetThirdTextBox.Properties.Appearance.Options.UseFont = True
+        Me.GetThirdTextBox.Properties.Appearance.Options.UseForeColor = True
+        Me.GetThirdTextBox.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetThirdTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetThirdTextBox.Properties.Mask.BeepOnError = True
+        Me.GetThirdTextBox.Properties.Mask.EditMask = "n0"
+        Me.GetThirdTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetThirdTextBox.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetThirdTextBox.Properties.NullText = " "
+        Me.GetThirdTextBox.Properties.ReadOnly = True
+        Me.GetThirdTextBox.Properties.ValidateOnEnterKey = True
+        Me.GetThirdTextBox.Size = New System.Drawing.Size(80, 22)
+        Me.GetThirdTextBox.TabIndex = 549
+        Me.GetThirdTextBox.Visible = False
         '
         'HoursLabel
         '
@@ -1526,12 +1526,12 @@ Partial Class MainForm3
         '
         'StatusLabel
         '
-        Me.StatusLabel.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.StatusLabel.Appearance.Options.UseFont = True
-        Me.StatusLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
-        Me.StatusLabel.Location = New System.Drawing.Point(522, 359)
-        Me.StatusLabel.Name = "LabelControl4"
-        Me.StatusLabel.Size = New System.Drawing.Size(110, 13)
+        Me.GetStatusLabel.Appearance.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetStatusLabel.Appearance.Options.UseFont = True
+        Me.GetStatusLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Horizontal
+        Me.GetStatusLabel.Location = New System.Drawing.Point(522, 359)
+        Me.GetStatusLabel.Name = "LabelControl4"
+        Me.GetStatusLabel.Size = New System.Drawing.Size(110, 13)
         ToolTipTitleItem6.Text = "test"
         ToolTipItem5.LeftIndent = 6
         ToolTipItem5.Text = "dsadasdasdasdasd"
@@ -1541,10 +1541,10 @@ Partial Class MainForm3
         SuperToolTip5.Items.Add(ToolTipItem5)
         SuperToolTip5.Items.Add(ToolTipSeparatorItem2)
         SuperToolTip5.Items.Add(ToolTipTitleItem7)
-        Me.StatusLabel.SuperTip = SuperToolTip5
-        Me.StatusLabel.TabIndex = 568
-        Me.StatusLabel.Text = "Giá Ngày khuyến mãi"
-        Me.StatusLabel.Visible = False
+        Me.GetStatusLabel.SuperTip = SuperToolTip5
+        Me.GetStatusLabel.TabIndex = 568
+        Me.GetStatusLabel.Text = "Giá Ngày khuyến mãi"
+        Me.GetStatusLabel.Visible = False
         '
         'FourthCheckBox
         '
@@ -1584,24 +1584,24 @@ Partial Class MainForm3
         Me.ClientSize = New System.Drawing.Size(1015, 625)
         Me.Controls.Add(Me.FifthCheckBox)
         Me.Controls.Add(Me.FourthCheckBox)
-        Me.Controls.Add(Me.StatusLabel)
+        Me.Controls.Add(Me.GetStatusLabel)
         Me.Controls.Add(Me.ValueTextBox)
         Me.Controls.Add(Me.HoursLabel)
-        Me.Controls.Add(Me.ThirdTextBox)
+        Me.Controls.Add(Me.GetThirdTextBox)
         Me.Controls.Add(Me.LabelControl30)
         Me.Controls.Add(Me.TextEdit25)
         Me.Controls.Add(Me.RadioGroup1)
         Me.Controls.Add(Me.LabelControl27)
-        Me.Controls.Add(Me.TextEdit22)
+        Me.Controls.Add(Me.GetTextEdit16)
         Me.Controls.Add(Me.LabelControl26)
-        Me.Controls.Add(Me.TextEdit21)
+        Me.Controls.Add(Me.GetTextEdit17)
         Me.Controls.Add(Me.LabelControl25)
         Me.Controls.Add(Me.GroupControl3)
-        Me.Controls.Add(Me.TextEdit20)
+        Me.Controls.Add(Me.GetTextEdit18)
         Me.Controls.Add(Me.PictureEdit4)
         Me.Controls.Add(Me.PictureEdit3)
         Me.Controls.Add(Me.PictureEdit2)
-        Me.Controls.Add(Me.TextEdit19)
+        Me.Controls.Add(Me.GetTextEdit20)
         Me.Controls.Add(Me.LabelControl19)
         Me.Controls.Add(Me.SimpleButton1)
         Me.Controls.Add(Me.LabelControl15)
@@ -1616,7 +1616,7 @@ Partial Class MainForm3
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl1.ResumeLayout(False)
         Me.GroupControl1.PerformLayout()
-        CType(Me.TitleTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetValueTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SecondLink.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FirstLink.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LookUpEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1657,7 +1657,7 @@ Partial Class MainForm3
         CType(Me.CheckEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit19.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit20.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1665,12 +1665,12 @@ Partial Class MainForm3
         Me.GroupControl3.ResumeLayout(False)
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit20.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit21.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit22.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit18.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit16.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RadioGroup1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextEdit25.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ValueTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FourthCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FifthCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()

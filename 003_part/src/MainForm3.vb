@@ -33,35 +33,35 @@ Public NotInheritable Partial Class MainForm3
     ''' control at run time therefore keeps its handlers.
     ''' </summary>
     Private WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
-    Private WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl25 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl24 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl23 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit3 As DevExpress.XtraEditors.TextEdit
     Private WithEvents TextEdit4 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl22 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit5 As DevExpress.XtraEditors.TextEdit
     Private WithEvents TextEdit6 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl21 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl20 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit8 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl29 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl30 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetFirstLabel As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit11 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl31 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit12 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
-    Private WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetSecondLabel As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl19 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl27 As DevExpress.XtraEditors.LabelControl
     Private WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
-    Private WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
-    Private WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl26 As DevExpress.XtraEditors.LabelControl
+    Private WithEvents GetLabelControl28 As DevExpress.XtraEditors.LabelControl
     Private WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     Private WithEvents CheckEdit6 As DevExpress.XtraEditors.CheckEdit
     Private WithEvents CheckEdit7 As DevExpress.XtraEditors.CheckEdit
@@ -95,17 +95,17 @@ Public NotInheritable Partial Class MainForm3
     Private WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit17 As DevExpress.XtraEditors.TextEdit
     Private WithEvents TextEdit18 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents TextEdit19 As DevExpress.XtraEditors.TextEdit
+    Private WithEvents GetTextEdit20 As DevExpress.XtraEditors.TextEdit
     Private WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
     Private WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
     Private WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
     Private WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
-    Private WithEvents TextEdit20 As DevExpress.XtraEditors.TextEdit
-    Private WithEvents TextEdit21 As DevExpress.XtraEditors.TextEdit
+    Private WithEvents GetTextEdit18 As DevExpress.XtraEditors.TextEdit
+    Private WithEvents GetTextEdit17 As DevExpress.XtraEditors.TextEdit
     Private WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
     Private WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
     Private WithEvents RadioGroup1 As DevExpress.XtraEditors.RadioGroup
-    Private WithEvents TextEdit22 As DevExpress.XtraEditors.TextEdit
+    Private WithEvents GetTextEdit16 As DevExpress.XtraEditors.TextEdit
     Private WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
     Private WithEvents HoursLabel As DevExpress.XtraEditors.LabelControl
     Private WithEvents TextEdit25 As DevExpress.XtraEditors.TextEdit

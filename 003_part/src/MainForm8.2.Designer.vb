@@ -1,81 +1,81 @@
 Partial Public NotInheritable Class MainForm8
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents textEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit01 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents checkEdit10 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents groupControl7 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents comboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetCheckEdit11 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetGroupControl68 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetUnitCombo As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents simpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents textEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit07 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents checkEdit11 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents checkEdit12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit03 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents label1 As System.Windows.Forms.Label
-    Friend WithEvents textEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit74 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label2 As System.Windows.Forms.Label
-    Friend WithEvents textEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit73 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label3 As System.Windows.Forms.Label
-    Friend WithEvents textEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit71 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label4 As System.Windows.Forms.Label
-    Friend WithEvents textEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit70 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label5 As System.Windows.Forms.Label
-    Friend WithEvents textEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit69 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label6 As System.Windows.Forms.Label
-    Friend WithEvents textEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit37 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label7 As System.Windows.Forms.Label
-    Friend WithEvents textEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents spinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetTextEdit31 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSpinEdit26 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label8 As System.Windows.Forms.Label
     Friend WithEvents tabPage5 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents groupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetGroupControl04 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents simpleButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents textEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetComboBoxEdit05 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit12 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents checkEdit13 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents checkEdit14 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetLookUpEdit33 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCheckEdit34 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetOptionCheck13 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents simpleButton4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents textEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit25 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl21 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit65 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents simpleButton5 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton6 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents labelControl24 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl25 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit21 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents simpleButton7 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents lookUpEdit14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetItemLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl26 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents memoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetMemoEdit51 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents labelControl28 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl29 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit15 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents lookUpEdit16 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetEndLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondEndLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents memoEdit2 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents labelControl31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit17 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit59 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents tabPage6 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents checkEdit15 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents checkEdit16 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents checkEdit17 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetActiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetReverseDeliveryCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetActiveCheck1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents labelControl32 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit18 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetAmountLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents label9 As System.Windows.Forms.Label
-    Friend WithEvents textEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents groupControl9 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents textEdit18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textEdit19 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textEdit20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textEdit21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textEdit22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textEdit23 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents textEdit24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit75 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit72 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFilePathEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFilePathEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFilePathEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents simpleButton8 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton9 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton10 As DevExpress.XtraEditors.SimpleButton

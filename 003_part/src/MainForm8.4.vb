@@ -1,28 +1,28 @@
 Partial Public Class MainForm8
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents checkEdit31 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetOptionCheck12 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents actionButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents labelControl41 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents nameText As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents checkEdit32 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetSecondCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents categoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl44 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit21 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit54 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl45 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit22 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit48 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl46 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit23 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents commentMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetLookUpEdit41 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCommentMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents commentLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents dateLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetDateLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl49 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit25 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents comboBoxEdit9 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetRecordLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetPriorityCombo As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents labelControl50 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents comboBoxEdit10 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents autoCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents checkEdit35 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetAutoCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetThirdCheck As DevExpress.XtraEditors.CheckEdit
 
     Private isAddressImport As Boolean
     Private guidMyProfile As String
@@ -81,11 +81,11 @@ Partial Public Class MainForm8
             ' records.
             If isAddressImport Then
                 'Profil-Daten werden aus Adress-Datenbank-Tabelle importiert
-                SaveButton2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144241714))
+                linkedItemsBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144241714))
                 TopBar.Visible = False
                 ResetControlValues()
             Else
-                SaveButton2.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
+                linkedItemsBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
                 TopBar.Visible = True
                 ' This is built from profile.Fields before LoadView runs.
                 _categoryName = SqlClauseBuilder.BuildArrayValueList(guidMyProfile, profile.Fields, True)

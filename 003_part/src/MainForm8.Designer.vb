@@ -5,7 +5,7 @@ Partial Public Class MainForm8
     Friend WithEvents OpenButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TopBar As DevExpress.XtraBars.Bar
     Friend WithEvents StatusBar As DevExpress.XtraBars.Bar
-    Friend WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSaveButton2 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
@@ -20,59 +20,59 @@ Partial Public Class MainForm8
     Friend WithEvents StatusTextItem As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents UserInfoItem As DevExpress.XtraBars.BarStaticItem
     Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SearchTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSearchTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FilterLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AmountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CustomerLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents ProductLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents RegionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCustomerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetProductLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetRegionLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents CodeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CodeTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NameTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents ActiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetActiveCheck2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ApprovedCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents EmailTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetEmailTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PhoneLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AddressLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CountryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCountryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents CityLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents StateLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetStateLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents DetailsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents StatusLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetStatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ZipLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ImportDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents MainTabs As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents GeneralTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents ApplyButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetApplyButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ShowHiddenCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents SortLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSortLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents SortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AdvancedTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ColumnsGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents ChangedCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetChangedCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents LockedCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ReadOnlyCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetReadOnlyCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ReadOnlyLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ChannelLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents LanguageLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetChannelLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLanguageLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents HistoryTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents HistoryGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents TimeZoneLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTimeZoneLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TimeZoneLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NotifyCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents NotifyLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ProductSearch As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents ProductGrid As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GridTab As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GridGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetGridGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SelectAllCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ConfirmCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetConfirmCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
 End Class

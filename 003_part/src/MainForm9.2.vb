@@ -201,7 +201,7 @@ Partial Public NotInheritable Class MainForm9
                 FormLauncher.ItemCodes(3) = TextBox84.Text
 
 
-                FormLauncher.ItemCodes(4) = TextBox85.Text
+                FormLauncher.ItemCodes(4) = TextBox35.Text
                 FormLauncher.ItemCodes(5) = TextBox84.Text
                 FormLauncher.ItemCodes(6) = TextBox83.Text
                 FormLauncher.ItemCodes(7) = TextBox82.Text

@@ -599,7 +599,7 @@ Partial Public NotInheritable Class MainGridForm
             ' The selection is cleared first so the result reflects only this pass.
             MainGridView().ClearSelection()
 
-            MainGridControl().BeginUpdate()
+            MainGrid().BeginUpdate()
             ' i is passed directly as the row handle for each row up to RowCount.
             For i As Integer = 0 To MainGridView().RowCount - 1
 
@@ -617,7 +617,7 @@ Partial Public NotInheritable Class MainGridForm
 
         Finally
             ' EndUpdate sits in Finally so the grid is redrawn even when a row check throws.
-            MainGridControl().EndUpdate()
+            MainGrid().EndUpdate()
             SplashScreenManager.CloseForm(False)
 
         End Try

@@ -92,8 +92,8 @@ Partial Public NotInheritable Class OptionsForm3
             ThemeLookup.Tag = w
             GridHelper.BindLookUpFromFile(ThemeLookup, CStr(ThemeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
-            PrintThemeLookup.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(PrintThemeLookup, CStr(PrintThemeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            FontLookup.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(FontLookup, CStr(FontLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
             Dim lines As New List(Of String)
             lines.Add(CallerVerifier.GetString2(-1142270571))
@@ -159,11 +159,11 @@ Partial Public NotInheritable Class OptionsForm3
             BackColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142271983)).Value)
             ShowGridCheck.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1142271931)).Value)
 
-            PrimarySpin.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272140)).Value)
+            ThemeSpin.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272140)).Value)
             ShadowColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272222)).Value)
             BorderColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272246)).Value)
             SeparatorColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272238)).Value)
-            SeparatorCheck.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272163)).Value)
+            ThemeCheck.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272163)).Value)
 
             PreviewSpin.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142271751)).Value)
             PreviewColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142271831)).Value)
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class OptionsForm3
             ' A failure on the print theme only raises a timed alert, so the fields below are
             ' still read.
             Try
-                PrintThemeLookup.EditValue = AppHelper.ParseIntOrNull(mmxml.Element(CallerVerifier.GetString2(-1144118778)).Value)
+                FontLookup.EditValue = AppHelper.ParseIntOrNull(mmxml.Element(CallerVerifier.GetString2(-1144118778)).Value)
             Catch loadEx As Exception
                 GridHelper.ShowTimedAlert(loadEx.Message.ToString, 10000)
             End Try

@@ -11,10 +11,10 @@ Partial Public Class OptionsForm4
         Me.TabControl = New DevExpress.XtraTab.XtraTabControl()
         Me.TabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.FourthGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.TextEdit13 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit13 = New DevExpress.XtraEditors.TextEdit()
         Me.WinLabel9 = New System.Windows.Forms.Label()
         Me.WinLabel8 = New System.Windows.Forms.Label()
-        Me.ThirdCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetThirdCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me.BarManager = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar = New DevExpress.XtraBars.Bar()
         Me.Bar2 = New DevExpress.XtraBars.Bar()
@@ -29,28 +29,28 @@ Partial Public Class OptionsForm4
         Me.BarDockControl4 = New DevExpress.XtraBars.BarDockControl()
         Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
         Me.ThirdSpinner = New DevExpress.XtraEditors.SpinEdit()
-        Me.TextEdit12 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit12 = New DevExpress.XtraEditors.TextEdit()
         Me.ThirdButton = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.FifthTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.SpinEdit4 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetFifthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSpinEdit = New DevExpress.XtraEditors.SpinEdit()
         Me.EleventhLabel = New System.Windows.Forms.Label()
-        Me.SpinEdit3 = New DevExpress.XtraEditors.SpinEdit()
-        Me.CheckEdit3 = New DevExpress.XtraEditors.CheckEdit()
-        Me.CheckEdit4 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetSpinEdit2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit2 = New DevExpress.XtraEditors.CheckEdit()
         Me.SixthCaption = New DevExpress.XtraEditors.LabelControl()
         Me.FourthLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Group7 = New DevExpress.XtraEditors.GroupControl()
-        Me.TextEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetColorEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label11 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit10 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetColorEdit3 = New DevExpress.XtraEditors.TextEdit()
         Me.Label12 = New DevExpress.XtraEditors.LabelControl()
         Me.ColorEdit4 = New DevExpress.XtraEditors.ColorEdit()
         Me.WinLabel6 = New System.Windows.Forms.Label()
-        Me.CheckEdit2 = New DevExpress.XtraEditors.CheckEdit()
-        Me.SpinEdit2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetCheckEdit4 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetSpinEdit4 = New DevExpress.XtraEditors.SpinEdit()
         Me.WinLabel7 = New System.Windows.Forms.Label()
-        Me.TextEdit11 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetColorEdit2 = New DevExpress.XtraEditors.TextEdit()
         Me.Label13 = New DevExpress.XtraEditors.LabelControl()
         Me.Group5 = New DevExpress.XtraEditors.GroupControl()
         Me.SecondButton = New DevExpress.XtraEditors.SimpleButton()
@@ -59,55 +59,55 @@ Partial Public Class OptionsForm4
         Me.SecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.FourthColorPicker = New DevExpress.XtraEditors.ColorEdit()
         Me.SeventhLabel = New System.Windows.Forms.Label()
-        Me.SecondCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetSecondCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me.FifthColorPicker = New DevExpress.XtraEditors.ColorEdit()
         Me.EighthLabel = New System.Windows.Forms.Label()
         Me.SixthColorPicker = New DevExpress.XtraEditors.ColorEdit()
         Me.NinthLabel = New System.Windows.Forms.Label()
         Me.SecondSpinner = New DevExpress.XtraEditors.SpinEdit()
         Me.TenthLabel = New System.Windows.Forms.Label()
-        Me.ThirdTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetThirdTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.ThirdCaption = New DevExpress.XtraEditors.LabelControl()
-        Me.FourthTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFourthTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.FourthCaption = New DevExpress.XtraEditors.LabelControl()
         Me.SimpleButton = New DevExpress.XtraEditors.SimpleButton()
         Me.Group6 = New DevExpress.XtraEditors.GroupControl()
         Me.WinLabel = New System.Windows.Forms.Label()
-        Me.LookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSearchLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.ColorEdit = New DevExpress.XtraEditors.ColorEdit()
         Me.WinLabel2 = New System.Windows.Forms.Label()
-        Me.CheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit3 = New DevExpress.XtraEditors.CheckEdit()
         Me.ColorEdit2 = New DevExpress.XtraEditors.ColorEdit()
         Me.WinLabel3 = New System.Windows.Forms.Label()
         Me.ColorEdit3 = New DevExpress.XtraEditors.ColorEdit()
         Me.WinLabel4 = New System.Windows.Forms.Label()
-        Me.SpinEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpinEdit3 = New DevExpress.XtraEditors.SpinEdit()
         Me.WinLabel5 = New System.Windows.Forms.Label()
-        Me.TextEdit7 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit4 = New DevExpress.XtraEditors.TextEdit()
         Me.Label9 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit8 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit3 = New DevExpress.XtraEditors.TextEdit()
         Me.Label10 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label = New DevExpress.XtraEditors.LabelControl()
         Me.Label2 = New DevExpress.XtraEditors.LabelControl()
         Me.SearchLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.GridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.TabPage2 = New DevExpress.XtraTab.XtraTabPage()
         Me.Group = New DevExpress.XtraEditors.GroupControl()
-        Me.TextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit8 = New DevExpress.XtraEditors.TextEdit()
         Me.Label3 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit7 = New DevExpress.XtraEditors.TextEdit()
         Me.Label4 = New DevExpress.XtraEditors.LabelControl()
         Me.Group2 = New DevExpress.XtraEditors.GroupControl()
         Me.Group3 = New DevExpress.XtraEditors.GroupControl()
         Me.Label5 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit10 = New DevExpress.XtraEditors.TextEdit()
         Me.Group4 = New DevExpress.XtraEditors.GroupControl()
         Me.Label6 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit4 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit5 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit11 = New DevExpress.XtraEditors.TextEdit()
         Me.Label7 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEdit6 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetColorEdit4 = New DevExpress.XtraEditors.TextEdit()
         Me.Label8 = New DevExpress.XtraEditors.LabelControl()
         Me.TabPage3 = New DevExpress.XtraTab.XtraTabPage()
         Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
@@ -116,16 +116,16 @@ Partial Public Class OptionsForm4
         Me.FirstLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.FirstColorPicker = New DevExpress.XtraEditors.ColorEdit()
         Me.SecondLabel = New System.Windows.Forms.Label()
-        Me.FirstCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetFirstCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me.SecondColorPicker = New DevExpress.XtraEditors.ColorEdit()
         Me.ThirdLabel = New System.Windows.Forms.Label()
         Me.ThirdColorPicker = New DevExpress.XtraEditors.ColorEdit()
         Me.FourthLabel = New System.Windows.Forms.Label()
         Me.FirstSpinner = New DevExpress.XtraEditors.SpinEdit()
         Me.FifthLabel = New System.Windows.Forms.Label()
-        Me.FirstTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFirstTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.FirstCaption = New DevExpress.XtraEditors.LabelControl()
-        Me.SecondTextBox = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSecondTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.SecondCaption = New DevExpress.XtraEditors.LabelControl()
         Me.SecondGroup = New DevExpress.XtraEditors.GroupControl()
         Me.FifthCaption = New DevExpress.XtraEditors.LabelControl()
@@ -135,76 +135,76 @@ Partial Public Class OptionsForm4
         Me.TabPage.SuspendLayout()
         CType(Me.FourthGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FourthGroup.SuspendLayout()
-        CType(Me.TextEdit13.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ThirdCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit13.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetThirdCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BarManager, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirdSpinner.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit12.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FifthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CheckEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CheckEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit12.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetFifthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCheckEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCheckEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FourthLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group7, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group7.SuspendLayout()
-        CType(Me.TextEdit9.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetColorEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetColorEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ColorEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CheckEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCheckEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetColorEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group5, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group5.SuspendLayout()
         CType(Me.ThirdGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ThirdGroup.SuspendLayout()
         CType(Me.SecondLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FourthColorPicker.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SecondCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSecondCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FifthColorPicker.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SixthColorPicker.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SecondSpinner.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FourthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetFourthTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group6, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group6.SuspendLayout()
-        CType(Me.LookUpEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSearchLookUpEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ColorEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CheckEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCheckEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ColorEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ColorEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SpinEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LookUpEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSpinEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetLookUpEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SearchLookUpEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage2.SuspendLayout()
         CType(Me.Group, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group.SuspendLayout()
-        CType(Me.TextEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit8.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit7.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group2.SuspendLayout()
         CType(Me.Group3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group3.SuspendLayout()
-        CType(Me.TextEdit3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit10.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group4, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group4.SuspendLayout()
-        CType(Me.TextEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit5.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit9.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTextEdit11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetColorEdit4.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage3.SuspendLayout()
         CType(Me.FirstGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FirstGroup.SuspendLayout()
         CType(Me.FirstLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FirstColorPicker.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FirstCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetFirstCheckBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SecondColorPicker.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirdColorPicker.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FirstSpinner.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FirstTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SecondTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetFirstTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSecondTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SecondGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SecondGroup.SuspendLayout()
         CType(Me.ThirdLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -227,7 +227,7 @@ Partial Public Class OptionsForm4
         Me.TabPage.Controls.Add(Me.FourthLookUp)
         Me.TabPage.Controls.Add(Me.Group7)
         Me.TabPage.Controls.Add(Me.Group5)
-        Me.TabPage.Controls.Add(Me.LookUpEdit)
+        Me.TabPage.Controls.Add(Me.GetLookUpEdit2)
         Me.TabPage.Controls.Add(Me.Label)
         Me.TabPage.Controls.Add(Me.Label2)
         Me.TabPage.Controls.Add(Me.SearchLookUpEdit)
@@ -237,21 +237,21 @@ Partial Public Class OptionsForm4
         '
         'FourthGroup
         '
-        Me.FourthGroup.Controls.Add(Me.TextEdit13)
+        Me.FourthGroup.Controls.Add(Me.GetTextEdit13)
         Me.FourthGroup.Controls.Add(Me.WinLabel9)
         Me.FourthGroup.Controls.Add(Me.WinLabel8)
-        Me.FourthGroup.Controls.Add(Me.ThirdCheckBox)
+        Me.FourthGroup.Controls.Add(Me.GetThirdCheckBox)
         Me.FourthGroup.Controls.Add(Me.SimpleButton3)
         Me.FourthGroup.Controls.Add(Me.ThirdSpinner)
-        Me.FourthGroup.Controls.Add(Me.TextEdit12)
+        Me.FourthGroup.Controls.Add(Me.GetTextEdit12)
         Me.FourthGroup.Controls.Add(Me.ThirdButton)
         Me.FourthGroup.Controls.Add(Me.SimpleButton2)
-        Me.FourthGroup.Controls.Add(Me.FifthTextBox)
-        Me.FourthGroup.Controls.Add(Me.SpinEdit4)
+        Me.FourthGroup.Controls.Add(Me.GetFifthTextBox)
+        Me.FourthGroup.Controls.Add(Me.GetSpinEdit)
         Me.FourthGroup.Controls.Add(Me.EleventhLabel)
-        Me.FourthGroup.Controls.Add(Me.SpinEdit3)
-        Me.FourthGroup.Controls.Add(Me.CheckEdit3)
-        Me.FourthGroup.Controls.Add(Me.CheckEdit4)
+        Me.FourthGroup.Controls.Add(Me.GetSpinEdit2)
+        Me.FourthGroup.Controls.Add(Me.GetCheckEdit)
+        Me.FourthGroup.Controls.Add(Me.GetCheckEdit2)
         Me.FourthGroup.Location = New System.Drawing.Point(11, 436)
         Me.FourthGroup.Name = "FourthGroup"
         Me.FourthGroup.Size = New System.Drawing.Size(666, 108)
@@ -260,11 +260,11 @@ Partial Public Class OptionsForm4
         '
         'TextEdit13
         '
-        Me.TextEdit13.AllowDrop = True
-        Me.TextEdit13.Location = New System.Drawing.Point(154, 24)
-        Me.TextEdit13.Name = "TextEdit13"
-        Me.TextEdit13.Size = New System.Drawing.Size(296, 20)
-        Me.TextEdit13.TabIndex = 366
+        Me.GetTextEdit13.AllowDrop = True
+        Me.GetTextEdit13.Location = New System.Drawing.Point(154, 24)
+        Me.GetTextEdit13.Name = "TextEdit13"
+        Me.GetTextEdit13.Size = New System.Drawing.Size(296, 20)
+        Me.GetTextEdit13.TabIndex = 366
         '
         'WinLabel9
         '
@@ -286,12 +286,12 @@ Partial Public Class OptionsForm4
         '
         'ThirdCheckBox
         '
-        Me.ThirdCheckBox.Location = New System.Drawing.Point(483, 75)
-        Me.ThirdCheckBox.MenuManager = Me.BarManager
-        Me.ThirdCheckBox.Name = "ThirdCheckBox"
-        Me.ThirdCheckBox.Properties.Caption = "Aktif"
-        Me.ThirdCheckBox.Size = New System.Drawing.Size(175, 19)
-        Me.ThirdCheckBox.TabIndex = 378
+        Me.GetThirdCheckBox.Location = New System.Drawing.Point(483, 75)
+        Me.GetThirdCheckBox.MenuManager = Me.BarManager
+        Me.GetThirdCheckBox.Name = "ThirdCheckBox"
+        Me.GetThirdCheckBox.Properties.Caption = "Aktif"
+        Me.GetThirdCheckBox.Size = New System.Drawing.Size(175, 19)
+        Me.GetThirdCheckBox.TabIndex = 378
         '
         'BarManager
         '
@@ -431,11 +431,11 @@ Partial Public Class OptionsForm4
         '
         'TextEdit12
         '
-        Me.TextEdit12.AllowDrop = True
-        Me.TextEdit12.Location = New System.Drawing.Point(154, 49)
-        Me.TextEdit12.Name = "TextEdit12"
-        Me.TextEdit12.Size = New System.Drawing.Size(296, 20)
-        Me.TextEdit12.TabIndex = 368
+        Me.GetTextEdit12.AllowDrop = True
+        Me.GetTextEdit12.Location = New System.Drawing.Point(154, 49)
+        Me.GetTextEdit12.Name = "TextEdit12"
+        Me.GetTextEdit12.Size = New System.Drawing.Size(296, 20)
+        Me.GetTextEdit12.TabIndex = 368
         '
         'ThirdButton
         '
@@ -455,22 +455,22 @@ Partial Public Class OptionsForm4
         '
         'FifthTextBox
         '
-        Me.FifthTextBox.AllowDrop = True
-        Me.FifthTextBox.Location = New System.Drawing.Point(154, 75)
-        Me.FifthTextBox.Name = "FifthTextBox"
-        Me.FifthTextBox.Size = New System.Drawing.Size(296, 20)
-        Me.FifthTextBox.TabIndex = 375
+        Me.GetFifthTextBox.AllowDrop = True
+        Me.GetFifthTextBox.Location = New System.Drawing.Point(154, 75)
+        Me.GetFifthTextBox.Name = "FifthTextBox"
+        Me.GetFifthTextBox.Size = New System.Drawing.Size(296, 20)
+        Me.GetFifthTextBox.TabIndex = 375
         '
         'SpinEdit4
         '
-        Me.SpinEdit4.EditValue = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.SpinEdit4.Location = New System.Drawing.Point(114, 24)
-        Me.SpinEdit4.MenuManager = Me.BarManager
-        Me.SpinEdit4.Name = "SpinEdit4"
-        Me.SpinEdit4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit4.Properties.Mask.EditMask = "P"
-        Me.SpinEdit4.Size = New System.Drawing.Size(34, 20)
-        Me.SpinEdit4.TabIndex = 370
+        Me.GetSpinEdit.EditValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.GetSpinEdit.Location = New System.Drawing.Point(114, 24)
+        Me.GetSpinEdit.MenuManager = Me.BarManager
+        Me.GetSpinEdit.Name = "SpinEdit4"
+        Me.GetSpinEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit.Properties.Mask.EditMask = "P"
+        Me.GetSpinEdit.Size = New System.Drawing.Size(34, 20)
+        Me.GetSpinEdit.TabIndex = 370
         '
         'EleventhLabel
         '
@@ -483,32 +483,32 @@ Partial Public Class OptionsForm4
         '
         'SpinEdit3
         '
-        Me.SpinEdit3.EditValue = New Decimal(New Integer() {2, 0, 0, 0})
-        Me.SpinEdit3.Location = New System.Drawing.Point(114, 50)
-        Me.SpinEdit3.MenuManager = Me.BarManager
-        Me.SpinEdit3.Name = "SpinEdit3"
-        Me.SpinEdit3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit3.Properties.Mask.EditMask = "P"
-        Me.SpinEdit3.Size = New System.Drawing.Size(34, 20)
-        Me.SpinEdit3.TabIndex = 371
+        Me.GetSpinEdit2.EditValue = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.GetSpinEdit2.Location = New System.Drawing.Point(114, 50)
+        Me.GetSpinEdit2.MenuManager = Me.BarManager
+        Me.GetSpinEdit2.Name = "SpinEdit3"
+        Me.GetSpinEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit2.Properties.Mask.EditMask = "P"
+        Me.GetSpinEdit2.Size = New System.Drawing.Size(34, 20)
+        Me.GetSpinEdit2.TabIndex = 371
         '
         'CheckEdit3
         '
-        Me.CheckEdit3.Location = New System.Drawing.Point(483, 49)
-        Me.CheckEdit3.MenuManager = Me.BarManager
-        Me.CheckEdit3.Name = "CheckEdit3"
-        Me.CheckEdit3.Properties.Caption = "Aktif"
-        Me.CheckEdit3.Size = New System.Drawing.Size(175, 19)
-        Me.CheckEdit3.TabIndex = 373
+        Me.GetCheckEdit.Location = New System.Drawing.Point(483, 49)
+        Me.GetCheckEdit.MenuManager = Me.BarManager
+        Me.GetCheckEdit.Name = "CheckEdit3"
+        Me.GetCheckEdit.Properties.Caption = "Aktif"
+        Me.GetCheckEdit.Size = New System.Drawing.Size(175, 19)
+        Me.GetCheckEdit.TabIndex = 373
         '
         'CheckEdit4
         '
-        Me.CheckEdit4.Location = New System.Drawing.Point(483, 25)
-        Me.CheckEdit4.MenuManager = Me.BarManager
-        Me.CheckEdit4.Name = "CheckEdit4"
-        Me.CheckEdit4.Properties.Caption = "Aktif"
-        Me.CheckEdit4.Size = New System.Drawing.Size(175, 19)
-        Me.CheckEdit4.TabIndex = 372
+        Me.GetCheckEdit2.Location = New System.Drawing.Point(483, 25)
+        Me.GetCheckEdit2.MenuManager = Me.BarManager
+        Me.GetCheckEdit2.Name = "CheckEdit4"
+        Me.GetCheckEdit2.Properties.Caption = "Aktif"
+        Me.GetCheckEdit2.Size = New System.Drawing.Size(175, 19)
+        Me.GetCheckEdit2.TabIndex = 372
         '
         'SixthCaption
         '
@@ -533,16 +533,16 @@ Partial Public Class OptionsForm4
         '
         'Group7
         '
-        Me.Group7.Controls.Add(Me.TextEdit9)
+        Me.Group7.Controls.Add(Me.GetColorEdit)
         Me.Group7.Controls.Add(Me.Label11)
-        Me.Group7.Controls.Add(Me.TextEdit10)
+        Me.Group7.Controls.Add(Me.GetColorEdit3)
         Me.Group7.Controls.Add(Me.Label12)
         Me.Group7.Controls.Add(Me.ColorEdit4)
         Me.Group7.Controls.Add(Me.WinLabel6)
-        Me.Group7.Controls.Add(Me.CheckEdit2)
-        Me.Group7.Controls.Add(Me.SpinEdit2)
+        Me.Group7.Controls.Add(Me.GetCheckEdit4)
+        Me.Group7.Controls.Add(Me.GetSpinEdit4)
         Me.Group7.Controls.Add(Me.WinLabel7)
-        Me.Group7.Controls.Add(Me.TextEdit11)
+        Me.Group7.Controls.Add(Me.GetColorEdit2)
         Me.Group7.Controls.Add(Me.Label13)
         Me.Group7.Location = New System.Drawing.Point(12, 292)
         Me.Group7.Name = "Group7"
@@ -552,15 +552,15 @@ Partial Public Class OptionsForm4
         '
         'TextEdit9
         '
-        Me.TextEdit9.EditValue = "Roll / Panjang"
-        Me.TextEdit9.Location = New System.Drawing.Point(141, 24)
-        Me.TextEdit9.Name = "TextEdit9"
-        Me.TextEdit9.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit9.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit9.Properties.Mask.EditMask = "P"
-        Me.TextEdit9.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit9.Size = New System.Drawing.Size(44, 20)
-        Me.TextEdit9.TabIndex = 293
+        Me.GetColorEdit.EditValue = "Roll / Panjang"
+        Me.GetColorEdit.Location = New System.Drawing.Point(141, 24)
+        Me.GetColorEdit.Name = "TextEdit9"
+        Me.GetColorEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetColorEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetColorEdit.Properties.Mask.EditMask = "P"
+        Me.GetColorEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetColorEdit.Size = New System.Drawing.Size(44, 20)
+        Me.GetColorEdit.TabIndex = 293
         '
         'Label11
         '
@@ -573,15 +573,15 @@ Partial Public Class OptionsForm4
         '
         'TextEdit10
         '
-        Me.TextEdit10.EditValue = "Yard"
-        Me.TextEdit10.Location = New System.Drawing.Point(54, 24)
-        Me.TextEdit10.Name = "TextEdit10"
-        Me.TextEdit10.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit10.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit10.Properties.Mask.EditMask = "P"
-        Me.TextEdit10.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit10.Size = New System.Drawing.Size(40, 20)
-        Me.TextEdit10.TabIndex = 291
+        Me.GetColorEdit3.EditValue = "Yard"
+        Me.GetColorEdit3.Location = New System.Drawing.Point(54, 24)
+        Me.GetColorEdit3.Name = "TextEdit10"
+        Me.GetColorEdit3.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetColorEdit3.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetColorEdit3.Properties.Mask.EditMask = "P"
+        Me.GetColorEdit3.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetColorEdit3.Size = New System.Drawing.Size(40, 20)
+        Me.GetColorEdit3.TabIndex = 291
         '
         'Label12
         '
@@ -613,23 +613,23 @@ Partial Public Class OptionsForm4
         '
         'CheckEdit2
         '
-        Me.CheckEdit2.Location = New System.Drawing.Point(13, 52)
-        Me.CheckEdit2.MenuManager = Me.BarManager
-        Me.CheckEdit2.Name = "CheckEdit2"
-        Me.CheckEdit2.Properties.Caption = "Satuan"
-        Me.CheckEdit2.Size = New System.Drawing.Size(57, 19)
-        Me.CheckEdit2.TabIndex = 287
+        Me.GetCheckEdit4.Location = New System.Drawing.Point(13, 52)
+        Me.GetCheckEdit4.MenuManager = Me.BarManager
+        Me.GetCheckEdit4.Name = "CheckEdit2"
+        Me.GetCheckEdit4.Properties.Caption = "Satuan"
+        Me.GetCheckEdit4.Size = New System.Drawing.Size(57, 19)
+        Me.GetCheckEdit4.TabIndex = 287
         '
         'SpinEdit2
         '
-        Me.SpinEdit2.EditValue = New Decimal(New Integer() {12, 0, 0, 0})
-        Me.SpinEdit2.Location = New System.Drawing.Point(206, 81)
-        Me.SpinEdit2.MenuManager = Me.BarManager
-        Me.SpinEdit2.Name = "SpinEdit2"
-        Me.SpinEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit2.Properties.Mask.EditMask = "P"
-        Me.SpinEdit2.Size = New System.Drawing.Size(44, 20)
-        Me.SpinEdit2.TabIndex = 282
+        Me.GetSpinEdit4.EditValue = New Decimal(New Integer() {12, 0, 0, 0})
+        Me.GetSpinEdit4.Location = New System.Drawing.Point(206, 81)
+        Me.GetSpinEdit4.MenuManager = Me.BarManager
+        Me.GetSpinEdit4.Name = "SpinEdit2"
+        Me.GetSpinEdit4.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit4.Properties.Mask.EditMask = "P"
+        Me.GetSpinEdit4.Size = New System.Drawing.Size(44, 20)
+        Me.GetSpinEdit4.TabIndex = 282
         '
         'WinLabel7
         '
@@ -642,15 +642,15 @@ Partial Public Class OptionsForm4
         '
         'TextEdit11
         '
-        Me.TextEdit11.EditValue = "cm"
-        Me.TextEdit11.Location = New System.Drawing.Point(206, 51)
-        Me.TextEdit11.Name = "TextEdit11"
-        Me.TextEdit11.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit11.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit11.Properties.Mask.EditMask = "P"
-        Me.TextEdit11.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit11.Size = New System.Drawing.Size(44, 20)
-        Me.TextEdit11.TabIndex = 90
+        Me.GetColorEdit2.EditValue = "cm"
+        Me.GetColorEdit2.Location = New System.Drawing.Point(206, 51)
+        Me.GetColorEdit2.Name = "TextEdit11"
+        Me.GetColorEdit2.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetColorEdit2.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetColorEdit2.Properties.Mask.EditMask = "P"
+        Me.GetColorEdit2.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetColorEdit2.Size = New System.Drawing.Size(44, 20)
+        Me.GetColorEdit2.TabIndex = 90
         '
         'Label13
         '
@@ -690,16 +690,16 @@ Partial Public Class OptionsForm4
         Me.ThirdGroup.Controls.Add(Me.SecondLookUp)
         Me.ThirdGroup.Controls.Add(Me.FourthColorPicker)
         Me.ThirdGroup.Controls.Add(Me.SeventhLabel)
-        Me.ThirdGroup.Controls.Add(Me.SecondCheckBox)
+        Me.ThirdGroup.Controls.Add(Me.GetSecondCheckBox)
         Me.ThirdGroup.Controls.Add(Me.FifthColorPicker)
         Me.ThirdGroup.Controls.Add(Me.EighthLabel)
         Me.ThirdGroup.Controls.Add(Me.SixthColorPicker)
         Me.ThirdGroup.Controls.Add(Me.NinthLabel)
         Me.ThirdGroup.Controls.Add(Me.SecondSpinner)
         Me.ThirdGroup.Controls.Add(Me.TenthLabel)
-        Me.ThirdGroup.Controls.Add(Me.ThirdTextBox)
+        Me.ThirdGroup.Controls.Add(Me.GetThirdTextBox)
         Me.ThirdGroup.Controls.Add(Me.ThirdCaption)
-        Me.ThirdGroup.Controls.Add(Me.FourthTextBox)
+        Me.ThirdGroup.Controls.Add(Me.GetFourthTextBox)
         Me.ThirdGroup.Controls.Add(Me.FourthCaption)
         Me.ThirdGroup.Location = New System.Drawing.Point(315, 24)
         Me.ThirdGroup.Name = "ThirdGroup"
@@ -746,12 +746,12 @@ Partial Public Class OptionsForm4
         '
         'SecondCheckBox
         '
-        Me.SecondCheckBox.Location = New System.Drawing.Point(12, 35)
-        Me.SecondCheckBox.MenuManager = Me.BarManager
-        Me.SecondCheckBox.Name = "SecondCheckBox"
-        Me.SecondCheckBox.Properties.Caption = "Satuan"
-        Me.SecondCheckBox.Size = New System.Drawing.Size(57, 19)
-        Me.SecondCheckBox.TabIndex = 287
+        Me.GetSecondCheckBox.Location = New System.Drawing.Point(12, 35)
+        Me.GetSecondCheckBox.MenuManager = Me.BarManager
+        Me.GetSecondCheckBox.Name = "SecondCheckBox"
+        Me.GetSecondCheckBox.Properties.Caption = "Satuan"
+        Me.GetSecondCheckBox.Size = New System.Drawing.Size(57, 19)
+        Me.GetSecondCheckBox.TabIndex = 287
         '
         'FifthColorPicker
         '
@@ -813,15 +813,15 @@ Partial Public Class OptionsForm4
         '
         'ThirdTextBox
         '
-        Me.ThirdTextBox.EditValue = "Yard"
-        Me.ThirdTextBox.Location = New System.Drawing.Point(211, 34)
-        Me.ThirdTextBox.Name = "ThirdTextBox"
-        Me.ThirdTextBox.Properties.Appearance.Options.UseTextOptions = True
-        Me.ThirdTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.ThirdTextBox.Properties.Mask.EditMask = "P"
-        Me.ThirdTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.ThirdTextBox.Size = New System.Drawing.Size(44, 20)
-        Me.ThirdTextBox.TabIndex = 90
+        Me.GetThirdTextBox.EditValue = "Yard"
+        Me.GetThirdTextBox.Location = New System.Drawing.Point(211, 34)
+        Me.GetThirdTextBox.Name = "ThirdTextBox"
+        Me.GetThirdTextBox.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetThirdTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetThirdTextBox.Properties.Mask.EditMask = "P"
+        Me.GetThirdTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetThirdTextBox.Size = New System.Drawing.Size(44, 20)
+        Me.GetThirdTextBox.TabIndex = 90
         '
         'ThirdCaption
         '
@@ -834,15 +834,15 @@ Partial Public Class OptionsForm4
         '
         'FourthTextBox
         '
-        Me.FourthTextBox.EditValue = "Roll / Panjang"
-        Me.FourthTextBox.Location = New System.Drawing.Point(124, 34)
-        Me.FourthTextBox.Name = "FourthTextBox"
-        Me.FourthTextBox.Properties.Appearance.Options.UseTextOptions = True
-        Me.FourthTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.FourthTextBox.Properties.Mask.EditMask = "P"
-        Me.FourthTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.FourthTextBox.Size = New System.Drawing.Size(40, 20)
-        Me.FourthTextBox.TabIndex = 88
+        Me.GetFourthTextBox.EditValue = "Roll / Panjang"
+        Me.GetFourthTextBox.Location = New System.Drawing.Point(124, 34)
+        Me.GetFourthTextBox.Name = "FourthTextBox"
+        Me.GetFourthTextBox.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetFourthTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetFourthTextBox.Properties.Mask.EditMask = "P"
+        Me.GetFourthTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetFourthTextBox.Size = New System.Drawing.Size(40, 20)
+        Me.GetFourthTextBox.TabIndex = 88
         '
         'FourthCaption
         '
@@ -867,19 +867,19 @@ Partial Public Class OptionsForm4
         'Group6
         '
         Me.Group6.Controls.Add(Me.WinLabel)
-        Me.Group6.Controls.Add(Me.LookUpEdit2)
+        Me.Group6.Controls.Add(Me.GetSearchLookUpEdit)
         Me.Group6.Controls.Add(Me.ColorEdit)
         Me.Group6.Controls.Add(Me.WinLabel2)
-        Me.Group6.Controls.Add(Me.CheckEdit)
+        Me.Group6.Controls.Add(Me.GetCheckEdit3)
         Me.Group6.Controls.Add(Me.ColorEdit2)
         Me.Group6.Controls.Add(Me.WinLabel3)
         Me.Group6.Controls.Add(Me.ColorEdit3)
         Me.Group6.Controls.Add(Me.WinLabel4)
-        Me.Group6.Controls.Add(Me.SpinEdit)
+        Me.Group6.Controls.Add(Me.GetSpinEdit3)
         Me.Group6.Controls.Add(Me.WinLabel5)
-        Me.Group6.Controls.Add(Me.TextEdit7)
+        Me.Group6.Controls.Add(Me.GetTextEdit4)
         Me.Group6.Controls.Add(Me.Label9)
-        Me.Group6.Controls.Add(Me.TextEdit8)
+        Me.Group6.Controls.Add(Me.GetTextEdit3)
         Me.Group6.Controls.Add(Me.Label10)
         Me.Group6.Location = New System.Drawing.Point(5, 24)
         Me.Group6.Name = "Group6"
@@ -898,12 +898,12 @@ Partial Public Class OptionsForm4
         '
         'LookUpEdit2
         '
-        Me.LookUpEdit2.Location = New System.Drawing.Point(113, 162)
-        Me.LookUpEdit2.Name = "LookUpEdit2"
-        Me.LookUpEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.LookUpEdit2.Properties.NullText = ""
-        Me.LookUpEdit2.Size = New System.Drawing.Size(142, 20)
-        Me.LookUpEdit2.TabIndex = 300
+        Me.GetSearchLookUpEdit.Location = New System.Drawing.Point(113, 162)
+        Me.GetSearchLookUpEdit.Name = "LookUpEdit2"
+        Me.GetSearchLookUpEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetSearchLookUpEdit.Properties.NullText = ""
+        Me.GetSearchLookUpEdit.Size = New System.Drawing.Size(142, 20)
+        Me.GetSearchLookUpEdit.TabIndex = 300
         '
         'ColorEdit
         '
@@ -926,12 +926,12 @@ Partial Public Class OptionsForm4
         '
         'CheckEdit
         '
-        Me.CheckEdit.Location = New System.Drawing.Point(12, 35)
-        Me.CheckEdit.MenuManager = Me.BarManager
-        Me.CheckEdit.Name = "CheckEdit"
-        Me.CheckEdit.Properties.Caption = "Satuan"
-        Me.CheckEdit.Size = New System.Drawing.Size(57, 19)
-        Me.CheckEdit.TabIndex = 287
+        Me.GetCheckEdit3.Location = New System.Drawing.Point(12, 35)
+        Me.GetCheckEdit3.MenuManager = Me.BarManager
+        Me.GetCheckEdit3.Name = "CheckEdit"
+        Me.GetCheckEdit3.Properties.Caption = "Satuan"
+        Me.GetCheckEdit3.Size = New System.Drawing.Size(57, 19)
+        Me.GetCheckEdit3.TabIndex = 287
         '
         'ColorEdit2
         '
@@ -973,14 +973,14 @@ Partial Public Class OptionsForm4
         '
         'SpinEdit
         '
-        Me.SpinEdit.EditValue = New Decimal(New Integer() {8, 0, 0, 0})
-        Me.SpinEdit.Location = New System.Drawing.Point(211, 64)
-        Me.SpinEdit.MenuManager = Me.BarManager
-        Me.SpinEdit.Name = "SpinEdit"
-        Me.SpinEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.SpinEdit.Properties.Mask.EditMask = "P"
-        Me.SpinEdit.Size = New System.Drawing.Size(44, 20)
-        Me.SpinEdit.TabIndex = 282
+        Me.GetSpinEdit3.EditValue = New Decimal(New Integer() {8, 0, 0, 0})
+        Me.GetSpinEdit3.Location = New System.Drawing.Point(211, 64)
+        Me.GetSpinEdit3.MenuManager = Me.BarManager
+        Me.GetSpinEdit3.Name = "SpinEdit"
+        Me.GetSpinEdit3.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetSpinEdit3.Properties.Mask.EditMask = "P"
+        Me.GetSpinEdit3.Size = New System.Drawing.Size(44, 20)
+        Me.GetSpinEdit3.TabIndex = 282
         '
         'WinLabel5
         '
@@ -993,15 +993,15 @@ Partial Public Class OptionsForm4
         '
         'TextEdit7
         '
-        Me.TextEdit7.EditValue = "Yard"
-        Me.TextEdit7.Location = New System.Drawing.Point(211, 34)
-        Me.TextEdit7.Name = "TextEdit7"
-        Me.TextEdit7.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit7.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit7.Properties.Mask.EditMask = "P"
-        Me.TextEdit7.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit7.Size = New System.Drawing.Size(44, 20)
-        Me.TextEdit7.TabIndex = 90
+        Me.GetTextEdit4.EditValue = "Yard"
+        Me.GetTextEdit4.Location = New System.Drawing.Point(211, 34)
+        Me.GetTextEdit4.Name = "TextEdit7"
+        Me.GetTextEdit4.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit4.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit4.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit4.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit4.Size = New System.Drawing.Size(44, 20)
+        Me.GetTextEdit4.TabIndex = 90
         '
         'Label9
         '
@@ -1014,15 +1014,15 @@ Partial Public Class OptionsForm4
         '
         'TextEdit8
         '
-        Me.TextEdit8.EditValue = "Roll / Panjang"
-        Me.TextEdit8.Location = New System.Drawing.Point(124, 34)
-        Me.TextEdit8.Name = "TextEdit8"
-        Me.TextEdit8.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit8.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit8.Properties.Mask.EditMask = "P"
-        Me.TextEdit8.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit8.Size = New System.Drawing.Size(40, 20)
-        Me.TextEdit8.TabIndex = 88
+        Me.GetTextEdit3.EditValue = "Roll / Panjang"
+        Me.GetTextEdit3.Location = New System.Drawing.Point(124, 34)
+        Me.GetTextEdit3.Name = "TextEdit8"
+        Me.GetTextEdit3.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit3.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit3.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit3.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit3.Size = New System.Drawing.Size(40, 20)
+        Me.GetTextEdit3.TabIndex = 88
         '
         'Label10
         '
@@ -1035,14 +1035,14 @@ Partial Public Class OptionsForm4
         '
         'LookUpEdit
         '
-        Me.LookUpEdit.Location = New System.Drawing.Point(149, 12)
-        Me.LookUpEdit.MenuManager = Me.BarManager
-        Me.LookUpEdit.Name = "LookUpEdit"
-        Me.LookUpEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.LookUpEdit.Properties.DropDownRows = 10
-        Me.LookUpEdit.Properties.NullText = ""
-        Me.LookUpEdit.Size = New System.Drawing.Size(262, 20)
-        Me.LookUpEdit.TabIndex = 296
+        Me.GetLookUpEdit2.Location = New System.Drawing.Point(149, 12)
+        Me.GetLookUpEdit2.MenuManager = Me.BarManager
+        Me.GetLookUpEdit2.Name = "LookUpEdit"
+        Me.GetLookUpEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetLookUpEdit2.Properties.DropDownRows = 10
+        Me.GetLookUpEdit2.Properties.NullText = ""
+        Me.GetLookUpEdit2.Size = New System.Drawing.Size(262, 20)
+        Me.GetLookUpEdit2.TabIndex = 296
         '
         'Label
         '
@@ -1089,14 +1089,14 @@ Partial Public Class OptionsForm4
         '
         'Group
         '
-        Me.Group.Controls.Add(Me.TextEdit)
+        Me.Group.Controls.Add(Me.GetTextEdit8)
         Me.Group.Controls.Add(Me.Label3)
-        Me.Group.Controls.Add(Me.TextEdit2)
+        Me.Group.Controls.Add(Me.GetTextEdit7)
         Me.Group.Controls.Add(Me.Label4)
         Me.Group.Controls.Add(Me.Group2)
-        Me.Group.Controls.Add(Me.TextEdit5)
+        Me.Group.Controls.Add(Me.GetTextEdit11)
         Me.Group.Controls.Add(Me.Label7)
-        Me.Group.Controls.Add(Me.TextEdit6)
+        Me.Group.Controls.Add(Me.GetColorEdit4)
         Me.Group.Controls.Add(Me.Label8)
         Me.Group.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Group.Location = New System.Drawing.Point(0, 0)
@@ -1107,17 +1107,17 @@ Partial Public Class OptionsForm4
         '
         'TextEdit
         '
-        Me.TextEdit.EditValue = "0"
-        Me.TextEdit.Location = New System.Drawing.Point(367, 33)
-        Me.TextEdit.Name = "TextEdit"
-        Me.TextEdit.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit.Properties.Mask.EditMask = "P"
-        Me.TextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit.Size = New System.Drawing.Size(51, 26)
-        Me.TextEdit.TabIndex = 113
+        Me.GetTextEdit8.EditValue = "0"
+        Me.GetTextEdit8.Location = New System.Drawing.Point(367, 33)
+        Me.GetTextEdit8.Name = "TextEdit"
+        Me.GetTextEdit8.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit8.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit8.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit8.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit8.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit8.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit8.Size = New System.Drawing.Size(51, 26)
+        Me.GetTextEdit8.TabIndex = 113
         '
         'Label3
         '
@@ -1131,17 +1131,17 @@ Partial Public Class OptionsForm4
         '
         'TextEdit2
         '
-        Me.TextEdit2.EditValue = "0"
-        Me.TextEdit2.Location = New System.Drawing.Point(286, 33)
-        Me.TextEdit2.Name = "TextEdit2"
-        Me.TextEdit2.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit2.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit2.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit2.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit2.Properties.Mask.EditMask = "P"
-        Me.TextEdit2.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit2.Size = New System.Drawing.Size(40, 26)
-        Me.TextEdit2.TabIndex = 111
+        Me.GetTextEdit7.EditValue = "0"
+        Me.GetTextEdit7.Location = New System.Drawing.Point(286, 33)
+        Me.GetTextEdit7.Name = "TextEdit2"
+        Me.GetTextEdit7.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit7.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit7.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit7.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit7.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit7.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit7.Size = New System.Drawing.Size(40, 26)
+        Me.GetTextEdit7.TabIndex = 111
         '
         'Label4
         '
@@ -1166,7 +1166,7 @@ Partial Public Class OptionsForm4
         'Group3
         '
         Me.Group3.Controls.Add(Me.Label5)
-        Me.Group3.Controls.Add(Me.TextEdit3)
+        Me.Group3.Controls.Add(Me.GetTextEdit10)
         Me.Group3.Location = New System.Drawing.Point(15, 92)
         Me.Group3.Name = "Group3"
         Me.Group3.Size = New System.Drawing.Size(213, 68)
@@ -1185,22 +1185,22 @@ Partial Public Class OptionsForm4
         '
         'TextEdit3
         '
-        Me.TextEdit3.EditValue = ""
-        Me.TextEdit3.Location = New System.Drawing.Point(127, 33)
-        Me.TextEdit3.Name = "TextEdit3"
-        Me.TextEdit3.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit3.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit3.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit3.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit3.Properties.Mask.EditMask = "P"
-        Me.TextEdit3.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit3.Size = New System.Drawing.Size(56, 26)
-        Me.TextEdit3.TabIndex = 115
+        Me.GetTextEdit10.EditValue = ""
+        Me.GetTextEdit10.Location = New System.Drawing.Point(127, 33)
+        Me.GetTextEdit10.Name = "TextEdit3"
+        Me.GetTextEdit10.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit10.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit10.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit10.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit10.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit10.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit10.Size = New System.Drawing.Size(56, 26)
+        Me.GetTextEdit10.TabIndex = 115
         '
         'Group4
         '
         Me.Group4.Controls.Add(Me.Label6)
-        Me.Group4.Controls.Add(Me.TextEdit4)
+        Me.Group4.Controls.Add(Me.GetTextEdit9)
         Me.Group4.Location = New System.Drawing.Point(14, 27)
         Me.Group4.Name = "Group4"
         Me.Group4.Size = New System.Drawing.Size(214, 59)
@@ -1219,31 +1219,31 @@ Partial Public Class OptionsForm4
         '
         'TextEdit4
         '
-        Me.TextEdit4.EditValue = "0"
-        Me.TextEdit4.Location = New System.Drawing.Point(128, 27)
-        Me.TextEdit4.Name = "TextEdit4"
-        Me.TextEdit4.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit4.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit4.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit4.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit4.Properties.Mask.EditMask = "P"
-        Me.TextEdit4.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit4.Size = New System.Drawing.Size(55, 26)
-        Me.TextEdit4.TabIndex = 111
+        Me.GetTextEdit9.EditValue = "0"
+        Me.GetTextEdit9.Location = New System.Drawing.Point(128, 27)
+        Me.GetTextEdit9.Name = "TextEdit4"
+        Me.GetTextEdit9.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit9.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit9.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit9.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit9.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit9.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit9.Size = New System.Drawing.Size(55, 26)
+        Me.GetTextEdit9.TabIndex = 111
         '
         'TextEdit5
         '
-        Me.TextEdit5.EditValue = "0"
-        Me.TextEdit5.Location = New System.Drawing.Point(184, 33)
-        Me.TextEdit5.Name = "TextEdit5"
-        Me.TextEdit5.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit5.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit5.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit5.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit5.Properties.Mask.EditMask = "P"
-        Me.TextEdit5.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit5.Size = New System.Drawing.Size(56, 26)
-        Me.TextEdit5.TabIndex = 94
+        Me.GetTextEdit11.EditValue = "0"
+        Me.GetTextEdit11.Location = New System.Drawing.Point(184, 33)
+        Me.GetTextEdit11.Name = "TextEdit5"
+        Me.GetTextEdit11.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetTextEdit11.Properties.Appearance.Options.UseFont = True
+        Me.GetTextEdit11.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetTextEdit11.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetTextEdit11.Properties.Mask.EditMask = "P"
+        Me.GetTextEdit11.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetTextEdit11.Size = New System.Drawing.Size(56, 26)
+        Me.GetTextEdit11.TabIndex = 94
         '
         'Label7
         '
@@ -1257,17 +1257,17 @@ Partial Public Class OptionsForm4
         '
         'TextEdit6
         '
-        Me.TextEdit6.EditValue = "0"
-        Me.TextEdit6.Location = New System.Drawing.Point(68, 33)
-        Me.TextEdit6.Name = "TextEdit6"
-        Me.TextEdit6.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.TextEdit6.Properties.Appearance.Options.UseFont = True
-        Me.TextEdit6.Properties.Appearance.Options.UseTextOptions = True
-        Me.TextEdit6.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.TextEdit6.Properties.Mask.EditMask = "P"
-        Me.TextEdit6.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.TextEdit6.Size = New System.Drawing.Size(56, 26)
-        Me.TextEdit6.TabIndex = 92
+        Me.GetColorEdit4.EditValue = "0"
+        Me.GetColorEdit4.Location = New System.Drawing.Point(68, 33)
+        Me.GetColorEdit4.Name = "TextEdit6"
+        Me.GetColorEdit4.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetColorEdit4.Properties.Appearance.Options.UseFont = True
+        Me.GetColorEdit4.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetColorEdit4.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetColorEdit4.Properties.Mask.EditMask = "P"
+        Me.GetColorEdit4.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetColorEdit4.Size = New System.Drawing.Size(56, 26)
+        Me.GetColorEdit4.TabIndex = 92
         '
         'Label8
         '
@@ -1305,16 +1305,16 @@ Partial Public Class OptionsForm4
         Me.FirstGroup.Controls.Add(Me.FirstLookUp)
         Me.FirstGroup.Controls.Add(Me.FirstColorPicker)
         Me.FirstGroup.Controls.Add(Me.SecondLabel)
-        Me.FirstGroup.Controls.Add(Me.FirstCheckBox)
+        Me.FirstGroup.Controls.Add(Me.GetFirstCheckBox)
         Me.FirstGroup.Controls.Add(Me.SecondColorPicker)
         Me.FirstGroup.Controls.Add(Me.ThirdLabel)
         Me.FirstGroup.Controls.Add(Me.ThirdColorPicker)
         Me.FirstGroup.Controls.Add(Me.FourthLabel)
         Me.FirstGroup.Controls.Add(Me.FirstSpinner)
         Me.FirstGroup.Controls.Add(Me.FifthLabel)
-        Me.FirstGroup.Controls.Add(Me.FirstTextBox)
+        Me.FirstGroup.Controls.Add(Me.GetFirstTextBox)
         Me.FirstGroup.Controls.Add(Me.FirstCaption)
-        Me.FirstGroup.Controls.Add(Me.SecondTextBox)
+        Me.FirstGroup.Controls.Add(Me.GetSecondTextBox)
         Me.FirstGroup.Controls.Add(Me.SecondCaption)
         Me.FirstGroup.Location = New System.Drawing.Point(3, 3)
         Me.FirstGroup.Name = "FirstGroup"
@@ -1361,12 +1361,12 @@ Partial Public Class OptionsForm4
         '
         'FirstCheckBox
         '
-        Me.FirstCheckBox.Location = New System.Drawing.Point(12, 35)
-        Me.FirstCheckBox.MenuManager = Me.BarManager
-        Me.FirstCheckBox.Name = "FirstCheckBox"
-        Me.FirstCheckBox.Properties.Caption = "Satuan"
-        Me.FirstCheckBox.Size = New System.Drawing.Size(57, 19)
-        Me.FirstCheckBox.TabIndex = 287
+        Me.GetFirstCheckBox.Location = New System.Drawing.Point(12, 35)
+        Me.GetFirstCheckBox.MenuManager = Me.BarManager
+        Me.GetFirstCheckBox.Name = "FirstCheckBox"
+        Me.GetFirstCheckBox.Properties.Caption = "Satuan"
+        Me.GetFirstCheckBox.Size = New System.Drawing.Size(57, 19)
+        Me.GetFirstCheckBox.TabIndex = 287
         '
         'SecondColorPicker
         '
@@ -1428,15 +1428,15 @@ Partial Public Class OptionsForm4
         '
         'FirstTextBox
         '
-        Me.FirstTextBox.EditValue = "Yard"
-        Me.FirstTextBox.Location = New System.Drawing.Point(211, 34)
-        Me.FirstTextBox.Name = "FirstTextBox"
-        Me.FirstTextBox.Properties.Appearance.Options.UseTextOptions = True
-        Me.FirstTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.FirstTextBox.Properties.Mask.EditMask = "P"
-        Me.FirstTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.FirstTextBox.Size = New System.Drawing.Size(44, 20)
-        Me.FirstTextBox.TabIndex = 90
+        Me.GetFirstTextBox.EditValue = "Yard"
+        Me.GetFirstTextBox.Location = New System.Drawing.Point(211, 34)
+        Me.GetFirstTextBox.Name = "FirstTextBox"
+        Me.GetFirstTextBox.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetFirstTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetFirstTextBox.Properties.Mask.EditMask = "P"
+        Me.GetFirstTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetFirstTextBox.Size = New System.Drawing.Size(44, 20)
+        Me.GetFirstTextBox.TabIndex = 90
         '
         'FirstCaption
         '
@@ -1449,15 +1449,15 @@ Partial Public Class OptionsForm4
         '
         'SecondTextBox
         '
-        Me.SecondTextBox.EditValue = "Roll / Panjang"
-        Me.SecondTextBox.Location = New System.Drawing.Point(124, 34)
-        Me.SecondTextBox.Name = "SecondTextBox"
-        Me.SecondTextBox.Properties.Appearance.Options.UseTextOptions = True
-        Me.SecondTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.SecondTextBox.Properties.Mask.EditMask = "P"
-        Me.SecondTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.SecondTextBox.Size = New System.Drawing.Size(40, 20)
-        Me.SecondTextBox.TabIndex = 88
+        Me.GetSecondTextBox.EditValue = "Roll / Panjang"
+        Me.GetSecondTextBox.Location = New System.Drawing.Point(124, 34)
+        Me.GetSecondTextBox.Name = "SecondTextBox"
+        Me.GetSecondTextBox.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetSecondTextBox.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetSecondTextBox.Properties.Mask.EditMask = "P"
+        Me.GetSecondTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetSecondTextBox.Size = New System.Drawing.Size(40, 20)
+        Me.GetSecondTextBox.TabIndex = 88
         '
         'SecondCaption
         '
@@ -1522,26 +1522,26 @@ Partial Public Class OptionsForm4
         CType(Me.FourthGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FourthGroup.ResumeLayout(False)
         Me.FourthGroup.PerformLayout()
-        CType(Me.TextEdit13.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ThirdCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit13.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetThirdCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarManager, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirdSpinner.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit12.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FifthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CheckEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CheckEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit12.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetFifthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCheckEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCheckEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FourthLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group7, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group7.ResumeLayout(False)
         Me.Group7.PerformLayout()
-        CType(Me.TextEdit9.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit10.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetColorEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetColorEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ColorEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CheckEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCheckEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetColorEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group5, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group5.ResumeLayout(False)
         CType(Me.ThirdGroup, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1549,56 +1549,56 @@ Partial Public Class OptionsForm4
         Me.ThirdGroup.PerformLayout()
         CType(Me.SecondLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FourthColorPicker.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SecondCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSecondCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FifthColorPicker.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SixthColorPicker.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SecondSpinner.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FourthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetThirdTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetFourthTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group6, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group6.ResumeLayout(False)
         Me.Group6.PerformLayout()
-        CType(Me.LookUpEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSearchLookUpEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ColorEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CheckEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCheckEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ColorEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ColorEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SpinEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit7.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit8.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LookUpEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSpinEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetLookUpEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SearchLookUpEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage2.ResumeLayout(False)
         CType(Me.Group, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group.ResumeLayout(False)
         Me.Group.PerformLayout()
-        CType(Me.TextEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit8.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit7.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group2.ResumeLayout(False)
         CType(Me.Group3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group3.ResumeLayout(False)
         Me.Group3.PerformLayout()
-        CType(Me.TextEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit10.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group4.ResumeLayout(False)
         Me.Group4.PerformLayout()
-        CType(Me.TextEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit5.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TextEdit6.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit9.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTextEdit11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetColorEdit4.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage3.ResumeLayout(False)
         CType(Me.FirstGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FirstGroup.ResumeLayout(False)
         Me.FirstGroup.PerformLayout()
         CType(Me.FirstLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FirstColorPicker.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FirstCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetFirstCheckBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SecondColorPicker.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirdColorPicker.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FirstSpinner.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FirstTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SecondTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetFirstTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSecondTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SecondGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SecondGroup.ResumeLayout(False)
         Me.SecondGroup.PerformLayout()
@@ -1609,7 +1609,7 @@ Partial Public Class OptionsForm4
 
     Friend WithEvents TabControl As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents TabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit13 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents WinLabel9 As System.Windows.Forms.Label
     Friend WithEvents WinLabel8 As System.Windows.Forms.Label
     Friend WithEvents BarManager As DevExpress.XtraBars.BarManager
@@ -1625,63 +1625,63 @@ Partial Public Class OptionsForm4
     Friend WithEvents BarDockControl3 As DevExpress.XtraBars.BarDockControl
     Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
     Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents TextEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit12 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SpinEdit4 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents SpinEdit3 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents CheckEdit3 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Group7 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetColorEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetColorEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ColorEdit4 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents WinLabel6 As System.Windows.Forms.Label
-    Friend WithEvents CheckEdit2 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents SpinEdit2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetCheckEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetSpinEdit4 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents WinLabel7 As System.Windows.Forms.Label
-    Friend WithEvents TextEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetColorEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label13 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Group5 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SimpleButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Group6 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents WinLabel As System.Windows.Forms.Label
-    Friend WithEvents LookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSearchLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ColorEdit As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents WinLabel2 As System.Windows.Forms.Label
-    Friend WithEvents CheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheckEdit3 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ColorEdit2 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents WinLabel3 As System.Windows.Forms.Label
     Friend WithEvents ColorEdit3 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents WinLabel4 As System.Windows.Forms.Label
-    Friend WithEvents SpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GetSpinEdit3 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents WinLabel5 As System.Windows.Forms.Label
-    Friend WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit4 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label9 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label10 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents GridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents TabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents Group As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit8 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit7 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label4 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Group2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Group3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit10 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Group4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit4 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit11 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label7 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetColorEdit4 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label8 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TabPage3 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton

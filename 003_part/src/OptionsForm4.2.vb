@@ -67,17 +67,17 @@ Partial Public NotInheritable Class OptionsForm4
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetLookUpEdit().EditValue = AppHelper.ParseIntOrNull(root.Element("p13").Value)
+                GetLookUpEdit2().EditValue = AppHelper.ParseIntOrNull(root.Element("p13").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetFourthLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p111").Value)
+                FourthLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p111").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
-                GetThirdLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p1111").Value)
+                ThirdLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p1111").Value)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class OptionsForm4
             Catch
             End Try
             Try
-                GetSecondLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p23").Value)
+                SecondLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p23").Value)
             Catch
             End Try
             Try
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class OptionsForm4
             Catch
             End Try
             Try
-                GetFirstLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p28").Value)
+                FirstLookUp().EditValue = AppHelper.ParseIntOrNull(root.Element("p28").Value)
             Catch
             End Try
             Try

@@ -67,7 +67,7 @@ Partial Public NotInheritable Class OptionsForm4
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986532))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetLookUpEdit(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetLookUpEdit2(), False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -79,13 +79,13 @@ Partial Public NotInheritable Class OptionsForm4
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1144396810))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetFourthLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(FourthLookUp(), False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986421))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetThirdLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(ThirdLookUp(), False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class OptionsForm4
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986082))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetSecondLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(SecondLookUp(), False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class OptionsForm4
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142985812))
-                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(GetFirstLookUp(), False))
+                    xmlwrite.WriteString(AppHelper.GetLookUpValueOrNull(FirstLookUp(), False))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class OptionsForm4
     Private Sub OpenSecondDetailForm(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144288287)) Then
-                Dim fC = New StyleEditorForm(GetFourthTextBox(), GetThirdTextBox(), GetSecondSpinner(), GetFourthColorPicker(), GetSixthColorPicker(), GetFifthColorPicker(), GetSecondCheckBox(), GetSecondLookUp())
+                Dim fC = New StyleEditorForm(GetFourthTextBox(), GetThirdTextBox(), GetSecondSpinner(), GetFourthColorPicker(), GetSixthColorPicker(), GetFifthColorPicker(), GetSecondCheckBox(), SecondLookUp())
                 Me.AddOwnedForm(fC)
                 fC.Show()
             End If
@@ -439,7 +439,7 @@ Partial Public NotInheritable Class OptionsForm4
     Private Sub OpenThirdDetailForm(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144288287)) Then
-                Dim fC = New StyleEditorForm(GetSecondTextBox(), GetFirstTextBox(), GetFirstSpinner(), GetFirstColorPicker(), GetThirdColorPicker(), GetSecondColorPicker(), GetFirstCheckBox(), GetFirstLookUp())
+                Dim fC = New StyleEditorForm(GetSecondTextBox(), GetFirstTextBox(), GetFirstSpinner(), GetFirstColorPicker(), GetThirdColorPicker(), GetSecondColorPicker(), GetFirstCheckBox(), FirstLookUp())
                 Me.AddOwnedForm(fC)
                 fC.Show()
             End If

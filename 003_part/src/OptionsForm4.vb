@@ -41,8 +41,8 @@ Partial Public NotInheritable Class OptionsForm4
     Private Sub InitializeControlTags()
         Try
             Dim criIcon As String
-            GetLookUpEdit().Tag = CallerVerifier.GetString2(-1142048965) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), CallerVerifier.GetString2(-1144209865) & DataAccess.FalseText, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit(), CStr(GetLookUpEdit().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            GetLookUpEdit2().Tag = CallerVerifier.GetString2(-1142048965) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), CallerVerifier.GetString2(-1144209865) & DataAccess.FalseText, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(GetLookUpEdit2(), CStr(GetLookUpEdit2().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
             GetSearchLookUpEdit().Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
             ' This is the only list bound from the database rather than from a file, and it is

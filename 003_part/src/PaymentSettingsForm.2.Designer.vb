@@ -16,7 +16,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
     Friend WithEvents GetXtraTabControl As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents GetXtraTabPage4 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents GetGroupControl6 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetSimpleButton24 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GetSimpleButton25 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GetLabelControl29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetSimpleButton1 As DevExpress.XtraEditors.SimpleButton

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             config.ASP_UUID = Me.TextEdit4.Text
             config.ASP_APIToken = Me.TextEdit3.Text
             config.ASP_EndPoint = Me.TextEdit2.Text
-            config.ASP_Carriers = Me.TextEdit1.Text
+            config.ASP_Carriers = Me.GetTextEdit1.Text
 
             config.Mellon = New PaymentGateway2.PosSettings
             config.Mellon.POS_Endpoint = Me.TextEdit11.Text
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             ' previous text.
             config.Mellon.POS_Timeout = Convert.ToInt32(Me.SpinEdit1.Value)
             config.Mellon.POS_TokenAccessCustomer = Me.MellonAccessTokenEdit.Text
-            config.Mellon.POS_TokenRefreshCustomer = Me.TextEdit8.Text
+            config.Mellon.POS_TokenRefreshCustomer = Me.GetTextEdit30.Text
             If Not config.Mellon Is Nothing Then
                 Try
                     config.Mellon.POS_TokenRefreshCustomerTime = PaymentGateway2.CachedConfig.Mellon.POS_TokenRefreshCustomerTime

@@ -19,13 +19,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
             ' saved.
             If response IsNot Nothing Then
                 PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer = response.access
-                TextEdit6.Text = response.access
+                GetTextEdit28.Text = response.access
                 PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomerTime = Now
-                TextEdit5.Text = CStr(PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomerTime)
+                GetTextEdit29.Text = CStr(PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomerTime)
                 PaymentGateway2.CachedConfig.Mellon.POS_TokenRefreshCustomer = response.refresh
-                TextEdit8.Text = response.refresh
+                GetTextEdit30.Text = response.refresh
                 PaymentGateway2.CachedConfig.Mellon.POS_TokenRefreshCustomerTime = Now
-                TextEdit7.Text = CStr(PaymentGateway2.CachedConfig.Mellon.POS_TokenRefreshCustomerTime)
+                GetTextEdit31.Text = CStr(PaymentGateway2.CachedConfig.Mellon.POS_TokenRefreshCustomerTime)
                 PaymentGateway2.PersistPosConfig()
             End If
         Catch ex As Exception
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
     Private Async Sub SaveSettings(sender As Object, Args As EventArgs)
         Try
             SimpleButton2.Enabled = False
-            TextEdit1.Text = Await PaymentGateway2.ReadCodeAsync()
+            GetTextEdit1.Text = Await PaymentGateway2.ReadCodeAsync()
         Catch ex As Exception
         Finally
             ' Finally re-enables the button whether the read succeeds or throws.

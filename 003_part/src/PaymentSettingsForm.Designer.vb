@@ -150,7 +150,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
         GetTextEdit28 = New DevExpress.XtraEditors.TextEdit()
         GetGroupControl9 = New DevExpress.XtraEditors.GroupControl()
         GetSimpleButton23 = New DevExpress.XtraEditors.SimpleButton()
-        GetSimpleButton24 = New DevExpress.XtraEditors.SimpleButton()
+        SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
         GetLabelControl29 = New DevExpress.XtraEditors.LabelControl()
         GetSpinEdit4 = New DevExpress.XtraEditors.SpinEdit()
         GetTextEdit29 = New DevExpress.XtraEditors.TextEdit()

@@ -84,7 +84,7 @@ Partial Public NotInheritable Class ProductSyncForm
         Dim prodsg = Await ApiObject.Product.GetAll(AttributeLookup)
     End Sub
     Private Sub ToggleStrikeoutFonts(sender As Object, e As EventArgs)
-        If ToggleSwitch10.Checked Then
+        If OptionCheck.Checked Then
             ' Font(name, size) always builds a Regular, point-sized font, so any bold or italic
             ' style, or a non-point unit, set on these editors is lost in both branches.
             SortCheck.Font = New Font(SortCheck.Font.Name, SortCheck.Font.Size, FontStyle.Strikeout)

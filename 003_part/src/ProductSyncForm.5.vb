@@ -27,7 +27,7 @@ Partial Public NotInheritable Class ProductSyncForm
         Dim SkuProducts As List(Of WooCommerceNET.WooCommerce.v3.Product)
 
         Try
-            GridHelper.BindNoteColumn(LogGridView.GridControl, LogGridView, False)
+            GridHelper.BindNoteColumn(ResultGridView.GridControl, ResultGridView, False)
 
             ' Returns without logging anything when the flag call reports False.
             If Not Await WooCommerceSync.SetFlagAsync(False) Then Exit Sub
@@ -89,12 +89,12 @@ Partial Public NotInheritable Class ProductSyncForm
             Categories = Await WooCommerceSync.GetProductCategoriesAsync(ApiObject, 100)
             Elapsed = Now.Subtract(StartTime)
             ' Seconds are rounded to three places, so 1.23456 is logged as "1.235".
-            GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, LogGridView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, ResultGridView, Nothing, String.Empty, False)
 
             StartTime = Now
             CategoriesUpdated = WooCommerceSync.BuildCategoryTable(Categories)
             Elapsed = Now.Subtract(StartTime)
-            GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, LogGridView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, ResultGridView, Nothing, String.Empty, False)
 
             ' Single quotes in the folder name are doubled so the value stays inside the SQL
             ' string literal.
@@ -105,10 +105,10 @@ Partial Public NotInheritable Class ProductSyncForm
             ' Only Nothing stops here. An empty table skips the loop but still logs a total and
             ' the completion alert.
             If _fileTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow("Record Wrong / Empty", LogGridView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow("Record Wrong / Empty", ResultGridView, Nothing, String.Empty, False)
                 Exit Sub
             End If
-            GridHelper.AddTimestampedLogRow("Start login WooV3", LogGridView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow("Start login WooV3", ResultGridView, Nothing, String.Empty, False)
 
             ' StartTime is not reset inside the loop, so each row logs cumulative seconds since
             ' this point.
@@ -123,12 +123,12 @@ Partial Public NotInheritable Class ProductSyncForm
                 End With
 
                 Elapsed = Now.Subtract(StartTime)
-                GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, LogGridView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, ResultGridView, Nothing, String.Empty, False)
             Next
 
             ' Repeats the last cumulative value as the total for the loop.
             Elapsed = Now.Subtract(StartTime)
-            GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, LogGridView, Nothing, String.Empty, False)
+            GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, ResultGridView, Nothing, String.Empty, False)
 
             GridHelper.ShowErrorAlert("Completed", 5000)
 

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
             ' At least one of these three options is required. DeleteProductsCheck alone does not
             ' pass this check.
-            If EnableCheck.Checked = False And ProductsCheck.Checked = False And ExpandCheck.Checked = False Then
+            If EnableCheck.Checked = False And AutoRefreshCheck.Checked = False And ExpandCheck.Checked = False Then
                 Dim msg As String = "No synchronization type choosen"
                 XtraMessageBox.Show(msg, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class ProductSyncForm
             ' This branch only updates visibility for each listed item and then leaves at 90, so
             ' no other step runs. If an exception is thrown here, it is logged and the run
             ' continues with SetFlagAsync and the full sync.
-            If DeleteProductsCheck.Checked Then
+            If ReadOnlyCheck.Checked Then
                 Try
                     _dataFilePath = CallerVerifier.GetString2(-1144044582) & IIf(RemoteSync.IsDisabled, CallerVerifier.GetString2(-1143090625), String.Empty) & CallerVerifier.GetString2(-1142943069) & CallerVerifier.GetString2(-1142943074) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144100262)
 
@@ -326,7 +326,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
             Dim ImageView As DataView
 
-            If ProductsCheck.Checked Then
+            If AutoRefreshCheck.Checked Then
 
                 i = 0
                 WooCommerceSync.LoadMetaKeys(DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142940892)))

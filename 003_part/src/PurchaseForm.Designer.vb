@@ -1,10 +1,10 @@
 Partial Class PurchaseForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents BuyButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SecondaryViewerButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BuyProgressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents BuyCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents rbFilterByItemSales As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ItemsGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents ItemsGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
@@ -27,7 +27,7 @@ Partial Class PurchaseForm
     Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents FilterHintLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FilterApplyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents FilterActiveCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents StockFlagCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ReportGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ReportTitleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ReportPrintButton As DevExpress.XtraEditors.SimpleButton

@@ -1,12 +1,12 @@
 Partial Class RecordEditForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents date1 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents grid1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetSecondaryGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GetDateEditor As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents secondaryGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents contextMenu1 As ContextMenuStrip
-    Friend WithEvents menuItem1 As ToolStripMenuItem
+    Friend WithEvents GetFirstMenuItem As ToolStripMenuItem
     Friend WithEvents menuItem2 As ToolStripMenuItem
     Friend WithEvents menuItem3 As ToolStripMenuItem
     Friend WithEvents separator1 As ToolStripSeparator
@@ -15,36 +15,36 @@ Partial Class RecordEditForm2
     Friend WithEvents separator2 As ToolStripSeparator
     Friend WithEvents menuItem6 As ToolStripMenuItem
     Friend WithEvents subItem1 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents barButton10 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents barButton11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents lookUp3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetProgressBarItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetFifthButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetFirstLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents label20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents button2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetContinueButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents label21 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents button3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetThirdButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents label22 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents text15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text16 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSecondTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSeventhTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SixthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents barButton12 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents text18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNinthButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetFirstTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetEighthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents time1 As DevExpress.XtraEditors.TimeEdit
     Friend WithEvents button4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents barButton13 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents barButton14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetStatusItemThree As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetRowIndexStatusItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barButton15 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents barButton16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetSeventhButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents menuItem7 As ToolStripMenuItem
     Friend WithEvents separator3 As ToolStripSeparator
     Friend WithEvents menuItem8 As ToolStripMenuItem
     Friend WithEvents menuItem9 As ToolStripMenuItem
     Friend WithEvents label24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents text20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text21 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSecondTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFourthTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label25 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents text22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ThirteenthTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents separator4 As ToolStripSeparator
     Friend WithEvents menuItem10 As ToolStripMenuItem
     Friend WithEvents menuItem11 As ToolStripMenuItem

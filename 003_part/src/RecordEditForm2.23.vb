@@ -31,7 +31,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub ToggleColumnVisibility(sender As Object, e As EventArgs)
         ' A CheckState converts to Boolean as nonzero equals True, so both Checked and
         ' Indeterminate show the column and only Unchecked hides it.
-        secondaryGridView.Columns("Spalte_Übersetzungskontrolle_UA").Visible = firstCheckBox.CheckState
+        secondaryGridView.Columns("Spalte_Übersetzungskontrolle_UA").Visible = GetFirstCheckBox.CheckState
     End Sub
 
     Private Sub ToggleCustomizationForm(sender As Object, e As EventArgs)
@@ -115,18 +115,18 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub DistributeAmountAcrossRows()
         Try
             Dim bemessungswert As Decimal = AppHelper.ParseDecimalWithSeparators(CStr(baseAmountItem.EditValue))
-            If AppHelper.ParseDecimalWithSeparators(CStr(sixthTextBox.EditValue)) = 0 Then
+            If AppHelper.ParseDecimalWithSeparators(CStr(_text14.EditValue)) = 0 Then
                 GridHelper.ShowTimedAlert(Translate("Bitte geben Sie den Summenbetrag ein."), 10000)
                 Exit Sub
             End If
-            gridControl.BeginUpdate()
+            GetGridControl.BeginUpdate()
             Dim ia As Integer
             Dim ra As Decimal
             For ia = 0 To secondaryGridView.DataRowCount - 1
                 If secondaryGridView.IsGroupRow(ia) = False Then
                     ' Every row is focused in turn, so the focus ends on the last data row.
                     secondaryGridView.FocusedRowHandle = ia
-                    ra = bemessungswert * AppHelper.ParseRoundedDecimal(secondaryGridView.GetRowCellValue(ia, secondaryGridView.Columns("Menge")), 8) / AppHelper.ParseDecimalWithSeparators(CStr(sixthTextBox.EditValue))
+                    ra = bemessungswert * AppHelper.ParseRoundedDecimal(secondaryGridView.GetRowCellValue(ia, secondaryGridView.Columns("Menge")), 8) / AppHelper.ParseDecimalWithSeparators(CStr(_text14.EditValue))
                     secondaryGridView.SetRowCellValue(ia, secondaryGridView.Columns("Aufschlag"), ra)
                 End If
             Next
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
         Finally
             ' EndUpdate sits in Finally so the grid repaints even when a row throws.
-            gridControl.EndUpdate()
+            GetGridControl.EndUpdate()
         End Try
     End Sub
 
@@ -150,8 +150,8 @@ Partial Public NotInheritable Class RecordEditForm2
             ' Puts the difference into the surcharge, for example 120 − 100 = 20, and then
             ' recalculates. Both texts are parsed with the current culture. Non-numeric text
             ' throws and is swallowed, which leaves the surcharge unchanged.
-            If eighthTextEdit.EditValue > 0 Then
-                surchargeEdit.EditValue = Convert.ToDecimal(fourthTextBox.Text) - Convert.ToDecimal(eighthTextEdit.Text)
+            If EighthTextEdit.EditValue > 0 Then
+                surchargeEdit.EditValue = Convert.ToDecimal(fourthTextBox.Text) - Convert.ToDecimal(EighthTextEdit.Text)
                 RecalculateTotals2()
             End If
         Catch ex As Exception
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' The "Telefon" cell of the focused row is used as the id to search for. An empty cell
             ' opens nothing.
             If secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Telefon")) Is DBNull.Value = False Then
-                FormLauncher.OpenGridSearch(Me, CInt(secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Telefon"))), gridControl, String.Empty, Nothing, False, Nothing, secondaryGridView, Nothing, Nothing)
+                FormLauncher.OpenGridSearch(Me, CInt(secondaryGridView.GetRowCellValue(secondaryGridView.FocusedRowHandle, secondaryGridView.Columns("Telefon"))), GetGridControl, String.Empty, Nothing, False, Nothing, secondaryGridView, Nothing, Nothing)
             End If
         Catch ex As Exception
 
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' after it.
             Dim anmerkungsliste As New List(Of String)
 
-            anmerkungsliste.Add(CStr(firstLookUp.EditValue))
+            anmerkungsliste.Add(CStr(GetFirstLookUp.EditValue))
             ' A lookup that fails validation contributes an empty string, so its position stays
             ' filled.
             anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateSearchLookUpEdit(searchLookUp, String.Empty, False, False), searchLookUp.EditValue, String.Empty)))
@@ -299,11 +299,11 @@ Partial Public NotInheritable Class RecordEditForm2
             anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateLookUpEdit(lookUpSelector, String.Empty, False, False), lookUpSelector.EditValue, String.Empty)))
             anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateLookUpEdit(secondLookUp2, String.Empty, False, False), secondLookUp2.EditValue, String.Empty)))
             anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateLookUpEdit(lookUpEditor, String.Empty, False, False), lookUpEditor.EditValue, String.Empty)))
-            anmerkungsliste.Add(CStr(eighthTextEdit.EditValue))
+            anmerkungsliste.Add(CStr(EighthTextEdit.EditValue))
             anmerkungsliste.Add(CStr(surchargeEdit.EditValue))
-            anmerkungsliste.Add(CStr(notesMemo2.EditValue))
+            anmerkungsliste.Add(CStr(GetNotesMemo.EditValue))
             anmerkungsliste.Add(CStr(secondLookUp.EditValue))
-            anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateLookUpEdit(secondaryLookUp, String.Empty, False, False), secondaryLookUp.EditValue, String.Empty)))
+            anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateLookUpEdit(GetSecondaryLookUp, String.Empty, False, False), GetSecondaryLookUp.EditValue, String.Empty)))
             anmerkungsliste.Add(CStr(IIf(GridHelper.ValidateLookUpEdit(primaryLookUp, String.Empty, False, False), primaryLookUp.EditValue, String.Empty)))
             anmerkungsliste.Add(CStr(entryText1.EditValue))
             anmerkungsliste.Add(CStr(entryText23.EditValue))

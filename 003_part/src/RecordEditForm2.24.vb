@@ -25,7 +25,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143023683)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-                If ExportHelper.ProcessEntryCode(gridControl, secondaryGridView, entryText24.Text, Me.CategoryLabel, GetFormCode(), False, True, False, 0, 0, 0, 3, True, CallerVerifier.GetString2(-1144315611), dateEditor.DateTime, 0, 0, 0, 0, _flag15, _number11, _entryResult, 0, String.Empty, Me._byteValue3, 0, 0) Then
+                If ExportHelper.ProcessEntryCode(GetGridControl, secondaryGridView, entryText24.Text, Me.CategoryLabel, GetFormCode(), False, True, False, 0, 0, 0, 3, True, CallerVerifier.GetString2(-1144315611), GetDateEditor.DateTime, 0, 0, 0, 0, _flag15, _number11, _entryResult, 0, String.Empty, Me._byteValue3, 0, 0) Then
                     ' Lines are posted straight away only under this filter. The row is loaded
                     ' first, then handled by the locked or unlocked path. A Multiplier of 0 skips
                     ' that step.
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class RecordEditForm2
             secondaryGridView.ClearSelection()
             Me.secondaryGridView.SelectRow(secondaryGridView.FocusedRowHandle)
 
-            gridControl.Select()
+            GetGridControl.Select()
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1142714510) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     secondaryGridView.ClearSelection()
                     Me.secondaryGridView.SelectRow(secondaryGridView.FocusedRowHandle)
 
-                    gridControl.Select()
+                    GetGridControl.Select()
 
 
                 Catch ex As Exception

@@ -120,7 +120,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
 
 
-            Dim FRM As TextEntryForm = New TextEntryForm(TranslationModule.Translate(CallerVerifier.GetString2(-1144293231)), GetNotesMemo2(), 1, String.Empty, Nothing, Nothing)
+            Dim FRM As TextEntryForm = New TextEntryForm(TranslationModule.Translate(CallerVerifier.GetString2(-1144293231)), GetNotesMemo(), 1, String.Empty, Nothing, Nothing)
             AddOwnedForm(FRM)
             FRM.Show()
         Catch ex As Exception

@@ -20,8 +20,8 @@ Partial Public NotInheritable Class RecordEditForm2
     Friend WithEvents barButton21 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barButton22 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barButton23 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents lookUp4 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents text23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetPrimaryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TenthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents button5 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents barButton24 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barButton25 As DevExpress.XtraBars.BarButtonItem
@@ -31,22 +31,22 @@ Partial Public NotInheritable Class RecordEditForm2
     Friend WithEvents barButton27 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents barButton28 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents checkItem1 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents check1 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents check2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetFirstCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetToolbarCheckItem As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents label28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUp5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents tabControl1 As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents tabPage1 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents tabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents label29 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label31 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents text24 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text25 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text26 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents text27 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFifthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EighthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NinthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSixthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label32 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents memo1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetNotesMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents button6 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents menuItem19 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuItem20 As System.Windows.Forms.ToolStripMenuItem

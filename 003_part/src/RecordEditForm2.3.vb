@@ -25,7 +25,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Friend WithEvents menuItem28 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuItem29 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents label38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents text52 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSixthTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents barButton33 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents menuItem30 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents barButton34 As DevExpress.XtraBars.BarButtonItem
@@ -34,17 +34,17 @@ Partial Public NotInheritable Class RecordEditForm2
     Friend WithEvents menuItem31 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents button9 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents label39 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents searchLookUp2 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GetSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents GridView4 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents button10 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents menuItem32 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents barButton35 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents splitContainer1 As DevExpress.XtraGrid.GridSplitContainer
     Friend WithEvents label40 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents text53 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTotalCalcEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents barButton36 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents calc1 As DevExpress.XtraEditors.CalcEdit
-    Friend WithEvents text54 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BaseAmountEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label41 As DevExpress.XtraEditors.LabelControl
 
 #Region "Methods"

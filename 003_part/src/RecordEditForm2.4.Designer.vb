@@ -5,7 +5,7 @@ Partial Class RecordEditForm2
     Friend WithEvents primaryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents primaryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents secondaryLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents secondaryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondaryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents toolbarButtonOne As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents secondaryMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolbarButtonTwo As DevExpress.XtraBars.BarButtonItem
@@ -13,11 +13,11 @@ Partial Class RecordEditForm2
     Friend WithEvents entryText1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents mainTabs As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents firstTabPage As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents secondTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetSecondTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents secondaryButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents quaternaryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetQuaternaryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents tertiaryLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents quinaryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetQuinaryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents quaternaryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents notesMemo As DevExpress.XtraEditors.MemoExEdit
     Friend WithEvents dateField As DevExpress.XtraEditors.DateEdit

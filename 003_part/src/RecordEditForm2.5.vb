@@ -105,7 +105,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' precision matches the Math.Round places used in RecalculateTotals.
             GetSixthTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             GetTotalCalcEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetThirdTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            GetThirdTextEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             GetFifthTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             GetFourthTextBox().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             GetEighthTextEdit().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         If GetQuinaryLabel().Text.Length = 0 Then
                             GetQuaternaryLookUp().Visible = False
                             If GetQuaternaryLabel().Text.Length = 0 Then
-                                GetTertiaryLookUp().Visible = False
+                                tertiaryLookUp().Visible = False
                             End If
                         End If
                         DataAccess.ControlTypeName = reader(CallerVerifier.GetString2(-1142748822))
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         If GetQuinaryLabel().Text.Length = 0 Then
                             GetQuaternaryLookUp().Visible = False
                             If GetQuaternaryLabel().Text.Length = 0 Then
-                                GetTertiaryLookUp().Visible = False
+                                tertiaryLookUp().Visible = False
                             End If
                         End If
                         DataAccess.ControlTypeName = reader(CallerVerifier.GetString2(-1142748822))
@@ -392,7 +392,7 @@ Partial Public NotInheritable Class RecordEditForm2
             ' ColorSchemeIndex is the number of decimal places for every amount here, and
             ' Math.Round accepts only 0 to 28. AwayFromZero turns 2.345 at two places into 2.35,
             ' where the default banker's rounding would give 2.34.
-            GetThirdTextBox().EditValue = Math.Round((GetSixthTextBox().EditValue - GetTotalCalcEdit().EditValue) + otherAmount, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
+            GetThirdTextEdit().EditValue = Math.Round((GetSixthTextBox().EditValue - GetTotalCalcEdit().EditValue) + otherAmount, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
             GetFifthTextBox().EditValue = GridHelper.SumGridColumnRounded(GetSecondaryGridView(), CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
             ' Fourth is the third figure plus the fifth. For example, 100.00 - 20.00 + 5.00 gives
             ' 85.00 for third, and adding a fifth of 19.00 gives 104.00 for fourth.

@@ -83,31 +83,31 @@ Partial Public NotInheritable Class RecordEditForm2
         Try
             ' Sets the translated text first, without a count, so this button still has a caption
             ' if a later query throws. The empty catch leaves every later caption unchanged.
-            EleventhToolbarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
+            barButton15.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
 
             ' The record id is joined straight into the query text, so _recordId must be set
             ' before this runs.
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142747947) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            ThirdBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144850798)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
+            barButton25.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144850798)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142748053) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            TwelfthToolbarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144849797)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
+            barButton26.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144849797)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142748115) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            NinthToolbarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
+            barButton27.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142747670) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            TenthToolbarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
+            barButton17.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023181)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142747732) + _recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            EleventhToolbarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
+            barButton15.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039)) + CallerVerifier.GetString2(-1144066716) + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + CallerVerifier.GetString2(-1144100262)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub UpdateBarVisibility()
         Try
-            EighthButton.Visibility = CType(CInt(Not _isLocked), BarItemVisibility)
+            barButton18.Visibility = CType(CInt(Not _isLocked), BarItemVisibility)
             SecondBar.Visible = Not _isLocked
 
             ' The bar items are hidden only when both the grid control and the grid view are
@@ -123,30 +123,30 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
 
     Private Sub SetBarItemsVisible(ByVal visible As Boolean)
-        FirstButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        SecondButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        FifthBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        FourthButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        SixthBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        StatusItemThree.Visibility = CType(CInt(visible), BarItemVisibility)
+        barButton19.Visibility = CType(CInt(visible), BarItemVisibility)
+        barButton20.Visibility = CType(CInt(visible), BarItemVisibility)
+        barButton21.Visibility = CType(CInt(visible), BarItemVisibility)
+        barButton22.Visibility = CType(CInt(visible), BarItemVisibility)
+        barButton23.Visibility = CType(CInt(visible), BarItemVisibility)
+        barButton24.Visibility = CType(CInt(visible), BarItemVisibility)
     End Sub
 
     Private Sub ClearInputs()
         Try
 
             FirstTextBox.Text = String.Empty
-            DateEditor.Text = String.Empty
+            GetDateEditor.Text = String.Empty
             ' The time is reset to the current time rather than cleared, so the form always holds
             ' a time.
             TimeEditor.EditValue = Now()
-            FirstLookUp.EditValue = DBNull.Value
-            SeventhTextBox.Text = String.Empty
+            GetFirstLookUp.EditValue = DBNull.Value
+            GetSeventhTextBox.Text = String.Empty
             SecondTextBox2.Text = String.Empty
-            NotesMemo2.Text = String.Empty
+            GetNotesMemo.Text = String.Empty
             ThirteenthTextBox.Text = String.Empty
             TenthTextEdit.EditValue = DBNull.Value
             LookUpSelector.EditValue = DBNull.Value
-            SecondaryLookUp.EditValue = DBNull.Value
+            GetSecondaryLookUp.EditValue = DBNull.Value
             PrimaryLookUp.EditValue = DBNull.Value
             SearchLookUp.EditValue = DBNull.Value
             FirstTextEdit.EditValue = String.Empty
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class RecordEditForm2
             NinthTextEdit.EditValue = 0.0
             EntryText1.EditValue = 0.0
 
-            EleventhTextEdit.EditValue = String.Empty
+            GetEleventhTextBox.EditValue = String.Empty
 
             ResetEditors()
             ClearDetails()
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class RecordEditForm2
             BindDetails(False)
             ' Detaches the grid before clearing the details rows, so the grid does not draw the
             ' table while it is being emptied.
-            GridControl.DataSource = Nothing
+            GetGridControl.DataSource = Nothing
             TableLoader.DetailsTable.Rows.Clear()
         Catch ex As Exception
         End Try
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub LoadRecord()
         Try
             If _isLocked Then
-                DateEditor.DateTime = AppHelper.GetTodayShortDate()
+                GetDateEditor.DateTime = AppHelper.GetTodayShortDate()
                 TimeEditor.EditValue = AppHelper.GetTimeOfDayText()
                 GridHelper.SetLookUpEditValue(PrimaryLookUp, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713), String.Empty)), False)
 
@@ -271,15 +271,15 @@ Partial Public NotInheritable Class RecordEditForm2
                 If IDRK = String.Empty Then
                     ' A queried value of 0 or less leaves the lookup empty.
                     If RKunjMax > 0 Then
-                        FirstLookUp.EditValue = RKunjMax
+                        GetFirstLookUp.EditValue = RKunjMax
                     Else
-                        FirstLookUp.EditValue = DBNull.Value
+                        GetFirstLookUp.EditValue = DBNull.Value
                     End If
                 Else
-                    FirstLookUp.EditValue = Integer.Parse(IDRK)
+                    GetFirstLookUp.EditValue = Integer.Parse(IDRK)
                 End If
 
-                GridHelper.SetLookUpEditValue(SecondaryLookUp, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144396810), String.Empty)), False)
+                GridHelper.SetLookUpEditValue(GetSecondaryLookUp, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144396810), String.Empty)), False)
 
                 ' When a list of values is supplied, it fills the form in place of the normal
                 ' refresh and the caption update.
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class RecordEditForm2
                     RefreshForm()
                     UpdateCaptions()
                 End If
-                GridControl.Select()
+                GetGridControl.Select()
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142001352) & ex.Message.ToString, 10000)
@@ -305,7 +305,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub FillFromValues()
         Try
             ' An empty entry leaves its field unchanged.
-            If _allowedValues(0).Length > 0 Then FirstLookUp.EditValue = Convert.ToInt32(_allowedValues(0))
+            If _allowedValues(0).Length > 0 Then GetFirstLookUp.EditValue = Convert.ToInt32(_allowedValues(0))
             If _allowedValues(1).Length > 0 Then SearchLookUp.EditValue = Convert.ToInt32(_allowedValues(1))
             ' Assigned even when empty, so an empty entry clears this field.
             SecondTextEdit.EditValue = _allowedValues(2)
@@ -318,9 +318,9 @@ Partial Public NotInheritable Class RecordEditForm2
             If _allowedValues(7).Length > 0 Then LookUpEditor.EditValue = Convert.ToInt32(_allowedValues(7))
             If _allowedValues(8).Length > 0 Then EighthTextEdit.EditValue = _allowedValues(8)
             If _allowedValues(9).Length > 0 Then NinthTextEdit.EditValue = _allowedValues(9)
-            If _allowedValues(10).Length > 0 Then NotesMemo2.EditValue = _allowedValues(10)
+            If _allowedValues(10).Length > 0 Then GetNotesMemo.EditValue = _allowedValues(10)
             If _allowedValues(11).Length > 0 Then SecondLookUp.EditValue = Convert.ToInt32(_allowedValues(11))
-            If _allowedValues(12).Length > 0 Then SecondaryLookUp.EditValue = Convert.ToInt32(_allowedValues(12))
+            If _allowedValues(12).Length > 0 Then GetSecondaryLookUp.EditValue = Convert.ToInt32(_allowedValues(12))
             If _allowedValues(13).Length > 0 Then PrimaryLookUp.EditValue = Convert.ToInt32(_allowedValues(13))
             If _allowedValues(14).Length > 0 Then EntryText1.EditValue = _allowedValues(14)
 

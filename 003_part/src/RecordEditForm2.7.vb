@@ -215,9 +215,9 @@ Partial Public NotInheritable Class RecordEditForm2
 
             GridHelper.BindLookUpFromFile(GetQuaternaryLookUp(), CStr(GetQuaternaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
 
-            GetTertiaryLookUp().Tag = CallerVerifier.GetString2(-1142745880) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895385), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+            tertiaryLookUp().Tag = CallerVerifier.GetString2(-1142745880) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144895385), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
 
-            GridHelper.BindLookUpFromFile(GetTertiaryLookUp(), CStr(GetTertiaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(tertiaryLookUp(), CStr(tertiaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
 
             ConfigureLookupGrids()
         Catch

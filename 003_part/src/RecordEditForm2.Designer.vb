@@ -24,44 +24,44 @@ Partial NotInheritable Class RecordEditForm2
     Friend WithEvents _barButton8 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _text1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFirstTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _text2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label3 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _group1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetGroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text32 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFifthTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label7 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNinthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetRateEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label9 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetRateEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _barButton9 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _group2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _text7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetGroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GetCodeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetInfoEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetInfoEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label13 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetEleventhTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text11 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents _text12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFourthTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetThirdTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _text13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSecondTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label17 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _text14 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUp2 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents _searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GetQuaternaryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents searchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView12 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

@@ -134,20 +134,20 @@ Partial Public NotInheritable Class RecordEditForm4
                 ToDateEdit.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287695)), 2, MidpointRounding.AwayFromZero)
                 ' The total is always the sum of the two rounded parts. FilterValueEdit below is
                 ' its percentage at the rate in PathEdit. For example, 1250.00 at 18 gives 225.00.
-                TotalEdit.EditValue = FilterNameEdit.EditValue + ToDateEdit.EditValue
-                ValueEdit1.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287312)), 2, MidpointRounding.AwayFromZero)
-                ValueEdit2.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287365)), 2, MidpointRounding.AwayFromZero)
-                FilterValueEdit.EditValue = Math.Round(TotalEdit.EditValue * PathEdit.EditValue / 100, 2, MidpointRounding.AwayFromZero)
+                DescriptionEdit.EditValue = FilterNameEdit.EditValue + ToDateEdit.EditValue
+                AmountEdit.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287312)), 2, MidpointRounding.AwayFromZero)
+                QuantityEdit.EditValue = Math.Round(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144287365)), 2, MidpointRounding.AwayFromZero)
+                FilterValueEdit.EditValue = Math.Round(DescriptionEdit.EditValue * PathEdit.EditValue / 100, 2, MidpointRounding.AwayFromZero)
             End If
         Catch ex As Exception
             ' Any failure while reading or rounding zeroes all summary fields together, so none is
             ' left showing a stale partial result.
             FilterNameEdit.EditValue = 0
-            ValueEdit1.EditValue = 0
-            ValueEdit2.EditValue = 0
+            AmountEdit.EditValue = 0
+            QuantityEdit.EditValue = 0
             MinAmountEdit.EditValue = 0
             ToDateEdit.EditValue = 0
-            TotalEdit.EditValue = 0
+            DescriptionEdit.EditValue = 0
             FilterValueEdit.EditValue = 0
         End Try
     End Sub
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class RecordEditForm4
             ' midpoints away from zero. For example, 1000 at 18 gives 180.00. Text that is empty
             ' or not numeric throws, and the catch leaves both fields unchanged.
             CodeEdit.Text = CStr(Math.Round(Decimal.Divide(Decimal.Multiply(Convert.ToDecimal(NotesEdit.Text), Convert.ToDecimal(PathEdit.Text)), 100), 2, MidpointRounding.AwayFromZero))
-            FilterValueEdit.Text = CStr(Math.Round(Decimal.Divide(Decimal.Multiply(Convert.ToDecimal(TotalEdit.Text), Convert.ToDecimal(PathEdit.Text)), 100), 2, MidpointRounding.AwayFromZero))
+            FilterValueEdit.Text = CStr(Math.Round(Decimal.Divide(Decimal.Multiply(Convert.ToDecimal(DescriptionEdit.Text), Convert.ToDecimal(PathEdit.Text)), 100), 2, MidpointRounding.AwayFromZero))
         Catch
         End Try
     End Sub

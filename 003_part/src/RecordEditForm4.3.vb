@@ -6,13 +6,13 @@ Partial Public NotInheritable Class RecordEditForm4
 
     Private Sub CopyEditValues(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            GetNameEdit().EditValue = GetFilterNameEdit().EditValue
+            NameEdit().EditValue = FilterNameEdit().EditValue
             GetNotesEdit().EditValue = GetNotesSourceEdit().EditValue
-            GetAmountEdit().EditValue = GetToDateEdit().EditValue
+            GetAmountEdit().EditValue = DueDateEdit().EditValue
             GetCodeEdit().EditValue = GetFilterValueEdit().EditValue
             GetReferenceEdit().EditValue = GetReferenceSourceEdit().EditValue
             GetExtraEdit().EditValue = GetExtraSourceEdit().EditValue
-            GetQuantityEdit().EditValue = GetMinAmountEdit().EditValue
+            QuantityEdit().EditValue = MinAmountEdit().EditValue
             ' Save runs only after every copy above, so the saved record already holds the copied
             ' values. If any copy throws, nothing is saved.
             Save(Nothing, Nothing)
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class RecordEditForm4
     End Sub
 
     Private Sub CopyTextToClipboard(sender As Object, e As EventArgs)
-        Clipboard.SetText(GetResetEdit().Text)
+        Clipboard.SetText(ResetEdit().Text)
         GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143385732)), 5000)
     End Sub
 
@@ -81,13 +81,13 @@ Partial Public NotInheritable Class RecordEditForm4
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144822349)) Then
                 Dim int As String
-                If GetFirstLookUp().EditValue Is DBNull.Value Then
+                If FirstLookUp().EditValue Is DBNull.Value Then
                     int = -1
                 Else
-                    int = CStr(GetFirstLookUp().EditValue)
+                    int = CStr(FirstLookUp().EditValue)
                 End If
                 Dim form_page As New RecordGridForm62(CallerVerifier.GetString2(-1144124964), String.Empty, int, True, True, True,
-                    GetFirstLookUp(), Nothing)
+                    FirstLookUp(), Nothing)
                 Me.AddOwnedForm(form_page)
                 form_page.Show()
             End If

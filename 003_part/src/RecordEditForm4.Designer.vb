@@ -28,7 +28,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.PrintButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.AddButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.EditButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.ExportButtonItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetExportButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.SaveItem = New DevExpress.XtraBars.BarButtonItem()
         Me.DeleteButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.BottomBar = New DevExpress.XtraBars.Bar()
@@ -57,16 +57,16 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.QuantityLabel = New DevExpress.XtraEditors.LabelControl()
         Me.AmountLabel = New DevExpress.XtraEditors.LabelControl()
         Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetParentIdEdit = New DevExpress.XtraEditors.TextEdit()
         Me.NotesEdit = New DevExpress.XtraEditors.TextEdit()
         Me.NotesLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ReferenceLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.OwnerEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNotesEdit = New DevExpress.XtraEditors.TextEdit()
         Me.CategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.CategoryLabel = New DevExpress.XtraEditors.LabelControl()
         Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
         Me.RemarksMemo = New DevExpress.XtraEditors.MemoEdit()
-        Me.CommentEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetNotesSourceEdit = New DevExpress.XtraEditors.TextEdit()
         Me.DueDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.DueDateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FilterGroup = New DevExpress.XtraEditors.GroupControl()
@@ -75,19 +75,19 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.FilterNameLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FilterValueLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FilterDescriptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.FromDateEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetAmountEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ToDateEdit = New DevExpress.XtraEditors.TextEdit()
         Me.MinAmountEdit = New DevExpress.XtraEditors.TextEdit()
         Me.MinAmountLabel = New DevExpress.XtraEditors.LabelControl()
         Me.MaxAmountLabel = New DevExpress.XtraEditors.LabelControl()
         Me.StartLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.StartEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.EndEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetCodeEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFilterValueEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FilterNotesLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SearchButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ExportLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ExportPathEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.SortLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetExportPathEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetThirdLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.SortLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ResetButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ResetEdit = New DevExpress.XtraEditors.TextEdit()
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.FirstLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.FirstLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ShowDetailsButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.SecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.SecondLabel = New DevExpress.XtraEditors.LabelControl()
         Me.DeleteButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ThirdLookUp = New DevExpress.XtraEditors.LookUpEdit()
@@ -111,28 +111,28 @@ Partial Public NotInheritable Class RecordEditForm4
         CType(Me.DescriptionEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AmountEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.QuantityEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ReferenceEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetParentIdEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NotesEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.OwnerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetNotesEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CategoryLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RemarksMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CommentEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetNotesSourceEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DueDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DueDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FilterGroup.SuspendLayout()
         CType(Me.FilterNameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FilterValueEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FromDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetAmountEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ToDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MinAmountEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StartEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EndEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ExportPathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SortLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetCodeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetFilterValueEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetExportPathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetThirdLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ResetEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FirstLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SecondLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetSecondLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThirdLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.BarManager1.DockControls.Add(Me.RightDock)
         Me.BarManager1.DockControls.Add(Me.BottomDock)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.FirstButtonItem, Me.SaveButtonItem, Me.ClearButtonItem, Me.PrintButtonItem, Me.InfoStaticItem, Me.BrowseButtonItem, Me.AddButtonItem, Me.EditButtonItem, Me.DeleteButtonItem, Me.ExportButtonItem, Me.SaveItem})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.FirstButtonItem, Me.SaveButtonItem, Me.ClearButtonItem, Me.PrintButtonItem, Me.InfoStaticItem, Me.BrowseButtonItem, Me.AddButtonItem, Me.EditButtonItem, Me.DeleteButtonItem, Me.GetExportButtonItem, Me.SaveItem})
         Me.BarManager1.MainMenu = Me.TopBar
         Me.BarManager1.MaxItemId = 19
         Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.CheckEditRepository, Me.ActiveCheckRepository})
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.TopBar.DockCol = 0
         Me.TopBar.DockRow = 0
         Me.TopBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.TopBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.FirstButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ClearButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.AddButtonItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.EditButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ExportButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveItem), New DevExpress.XtraBars.LinkPersistInfo(Me.DeleteButtonItem)})
+        Me.TopBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.FirstButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ClearButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.AddButtonItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.EditButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetExportButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveItem), New DevExpress.XtraBars.LinkPersistInfo(Me.DeleteButtonItem)})
         Me.TopBar.OptionsBar.AllowQuickCustomization = False
         Me.TopBar.OptionsBar.DrawDragBorder = False
         Me.TopBar.OptionsBar.MultiLine = True
@@ -210,11 +210,11 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'ExportButtonItem
         '
-        Me.ExportButtonItem.Caption = CallerVerifier.GetString2(-1144202078)
-        Me.ExportButtonItem.Id = 17
-        Me.ExportButtonItem.ImageOptions.Image = ImageResources.LoadBitmap058()
-        Me.ExportButtonItem.Name = CallerVerifier.GetString2(-1143381822)
-        Me.ExportButtonItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.GetExportButtonItem.Caption = CallerVerifier.GetString2(-1144202078)
+        Me.GetExportButtonItem.Id = 17
+        Me.GetExportButtonItem.ImageOptions.Image = ImageResources.LoadBitmap058()
+        Me.GetExportButtonItem.Name = CallerVerifier.GetString2(-1143381822)
+        Me.GetExportButtonItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
         'SaveItem
         '
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.InputGroup.Controls.Add(Me.QuantityLabel)
         Me.InputGroup.Controls.Add(Me.AmountLabel)
         Me.InputGroup.Controls.Add(Me.DateLabel)
-        Me.InputGroup.Controls.Add(Me.ReferenceEdit)
+        Me.InputGroup.Controls.Add(Me.GetParentIdEdit)
         Me.InputGroup.Controls.Add(Me.NotesEdit)
         Me.InputGroup.Controls.Add(Me.NotesLabel)
         Me.InputGroup.Location = New System.Drawing.Point(14, 159)
@@ -540,18 +540,18 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'ReferenceEdit
         '
-        Me.ReferenceEdit.EditValue = CallerVerifier.GetString2(-1144287926)
-        Me.ReferenceEdit.EnterMoveNextControl = True
-        Me.ReferenceEdit.Location = New System.Drawing.Point(375, 24)
-        Me.ReferenceEdit.Name = CallerVerifier.GetString2(-1144287312)
-        Me.ReferenceEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.ReferenceEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.ReferenceEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
-        Me.ReferenceEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.ReferenceEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.ReferenceEdit.Properties.ReadOnly = True
-        Me.ReferenceEdit.Size = New System.Drawing.Size(88, 20)
-        Me.ReferenceEdit.TabIndex = 624
+        Me.GetParentIdEdit.EditValue = CallerVerifier.GetString2(-1144287926)
+        Me.GetParentIdEdit.EnterMoveNextControl = True
+        Me.GetParentIdEdit.Location = New System.Drawing.Point(375, 24)
+        Me.GetParentIdEdit.Name = CallerVerifier.GetString2(-1144287312)
+        Me.GetParentIdEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetParentIdEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetParentIdEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
+        Me.GetParentIdEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetParentIdEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetParentIdEdit.Properties.ReadOnly = True
+        Me.GetParentIdEdit.Size = New System.Drawing.Size(88, 20)
+        Me.GetParentIdEdit.TabIndex = 624
         '
         'NotesEdit
         '
@@ -589,19 +589,19 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'OwnerEdit
         '
-        Me.OwnerEdit.EditValue = CallerVerifier.GetString2(-1144287702)
-        Me.OwnerEdit.EnterMoveNextControl = True
-        Me.OwnerEdit.Location = New System.Drawing.Point(437, 135)
-        Me.OwnerEdit.Name = CallerVerifier.GetString2(-1144125052)
-        Me.OwnerEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Strikeout)
-        Me.OwnerEdit.Properties.Appearance.Options.UseFont = True
-        Me.OwnerEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.OwnerEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.OwnerEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
-        Me.OwnerEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.OwnerEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.OwnerEdit.Size = New System.Drawing.Size(58, 20)
-        Me.OwnerEdit.TabIndex = 642
+        Me.GetNotesEdit.EditValue = CallerVerifier.GetString2(-1144287702)
+        Me.GetNotesEdit.EnterMoveNextControl = True
+        Me.GetNotesEdit.Location = New System.Drawing.Point(437, 135)
+        Me.GetNotesEdit.Name = CallerVerifier.GetString2(-1144125052)
+        Me.GetNotesEdit.Properties.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Strikeout)
+        Me.GetNotesEdit.Properties.Appearance.Options.UseFont = True
+        Me.GetNotesEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetNotesEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetNotesEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
+        Me.GetNotesEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetNotesEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetNotesEdit.Size = New System.Drawing.Size(58, 20)
+        Me.GetNotesEdit.TabIndex = 642
         '
         'CategoryLookUp
         '
@@ -642,15 +642,15 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'CommentEdit
         '
-        Me.CommentEdit.EnterMoveNextControl = True
-        Me.CommentEdit.Location = New System.Drawing.Point(194, 56)
-        Me.CommentEdit.Name = CallerVerifier.GetString2(-1143377890)
-        Me.CommentEdit.Properties.Mask.BeepOnError = True
-        Me.CommentEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144287947)
-        Me.CommentEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
-        Me.CommentEdit.Properties.MaxLength = 10
-        Me.CommentEdit.Size = New System.Drawing.Size(41, 20)
-        Me.CommentEdit.TabIndex = 633
+        Me.GetNotesSourceEdit.EnterMoveNextControl = True
+        Me.GetNotesSourceEdit.Location = New System.Drawing.Point(194, 56)
+        Me.GetNotesSourceEdit.Name = CallerVerifier.GetString2(-1143377890)
+        Me.GetNotesSourceEdit.Properties.Mask.BeepOnError = True
+        Me.GetNotesSourceEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144287947)
+        Me.GetNotesSourceEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.GetNotesSourceEdit.Properties.MaxLength = 10
+        Me.GetNotesSourceEdit.Size = New System.Drawing.Size(41, 20)
+        Me.GetNotesSourceEdit.TabIndex = 633
         '
         'DueDateEdit
         '
@@ -688,14 +688,14 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.FilterGroup.Controls.Add(Me.FilterNameLabel)
         Me.FilterGroup.Controls.Add(Me.FilterValueLabel)
         Me.FilterGroup.Controls.Add(Me.FilterDescriptionLabel)
-        Me.FilterGroup.Controls.Add(Me.FromDateEdit)
+        Me.FilterGroup.Controls.Add(Me.GetAmountEdit)
         Me.FilterGroup.Controls.Add(Me.ToDateEdit)
         Me.FilterGroup.Controls.Add(Me.MinAmountEdit)
         Me.FilterGroup.Controls.Add(Me.MinAmountLabel)
         Me.FilterGroup.Controls.Add(Me.MaxAmountLabel)
         Me.FilterGroup.Controls.Add(Me.StartLabel)
-        Me.FilterGroup.Controls.Add(Me.StartEdit)
-        Me.FilterGroup.Controls.Add(Me.EndEdit)
+        Me.FilterGroup.Controls.Add(Me.GetCodeEdit)
+        Me.FilterGroup.Controls.Add(Me.GetFilterValueEdit)
         Me.FilterGroup.Controls.Add(Me.FilterNotesLabel)
         Me.FilterGroup.Location = New System.Drawing.Point(14, 294)
         Me.FilterGroup.Name = CallerVerifier.GetString2(-1144004115)
@@ -769,18 +769,18 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'FromDateEdit
         '
-        Me.FromDateEdit.EditValue = CallerVerifier.GetString2(-1144287926)
-        Me.FromDateEdit.EnterMoveNextControl = True
-        Me.FromDateEdit.Location = New System.Drawing.Point(375, 50)
-        Me.FromDateEdit.Name = CallerVerifier.GetString2(-1143574756)
-        Me.FromDateEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.FromDateEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.FromDateEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
-        Me.FromDateEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.FromDateEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.FromDateEdit.Properties.ReadOnly = True
-        Me.FromDateEdit.Size = New System.Drawing.Size(88, 20)
-        Me.FromDateEdit.TabIndex = 626
+        Me.GetAmountEdit.EditValue = CallerVerifier.GetString2(-1144287926)
+        Me.GetAmountEdit.EnterMoveNextControl = True
+        Me.GetAmountEdit.Location = New System.Drawing.Point(375, 50)
+        Me.GetAmountEdit.Name = CallerVerifier.GetString2(-1143574756)
+        Me.GetAmountEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetAmountEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetAmountEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
+        Me.GetAmountEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetAmountEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetAmountEdit.Properties.ReadOnly = True
+        Me.GetAmountEdit.Size = New System.Drawing.Size(88, 20)
+        Me.GetAmountEdit.TabIndex = 626
         '
         'ToDateEdit
         '
@@ -846,33 +846,33 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'StartEdit
         '
-        Me.StartEdit.EditValue = CallerVerifier.GetString2(-1144287926)
-        Me.StartEdit.EnterMoveNextControl = True
-        Me.StartEdit.Location = New System.Drawing.Point(375, 24)
-        Me.StartEdit.Name = CallerVerifier.GetString2(-1143574311)
-        Me.StartEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.StartEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.StartEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
-        Me.StartEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.StartEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.StartEdit.Properties.ReadOnly = True
-        Me.StartEdit.Size = New System.Drawing.Size(88, 20)
-        Me.StartEdit.TabIndex = 624
+        Me.GetCodeEdit.EditValue = CallerVerifier.GetString2(-1144287926)
+        Me.GetCodeEdit.EnterMoveNextControl = True
+        Me.GetCodeEdit.Location = New System.Drawing.Point(375, 24)
+        Me.GetCodeEdit.Name = CallerVerifier.GetString2(-1143574311)
+        Me.GetCodeEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetCodeEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetCodeEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
+        Me.GetCodeEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetCodeEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetCodeEdit.Properties.ReadOnly = True
+        Me.GetCodeEdit.Size = New System.Drawing.Size(88, 20)
+        Me.GetCodeEdit.TabIndex = 624
         '
         'EndEdit
         '
-        Me.EndEdit.EditValue = CallerVerifier.GetString2(-1144287926)
-        Me.EndEdit.EnterMoveNextControl = True
-        Me.EndEdit.Location = New System.Drawing.Point(135, 76)
-        Me.EndEdit.Name = CallerVerifier.GetString2(-1143574360)
-        Me.EndEdit.Properties.Appearance.Options.UseTextOptions = True
-        Me.EndEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.EndEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
-        Me.EndEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.EndEdit.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.EndEdit.Properties.ReadOnly = True
-        Me.EndEdit.Size = New System.Drawing.Size(87, 20)
-        Me.EndEdit.TabIndex = 622
+        Me.GetFilterValueEdit.EditValue = CallerVerifier.GetString2(-1144287926)
+        Me.GetFilterValueEdit.EnterMoveNextControl = True
+        Me.GetFilterValueEdit.Location = New System.Drawing.Point(135, 76)
+        Me.GetFilterValueEdit.Name = CallerVerifier.GetString2(-1143574360)
+        Me.GetFilterValueEdit.Properties.Appearance.Options.UseTextOptions = True
+        Me.GetFilterValueEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.GetFilterValueEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144011333)
+        Me.GetFilterValueEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.GetFilterValueEdit.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.GetFilterValueEdit.Properties.ReadOnly = True
+        Me.GetFilterValueEdit.Size = New System.Drawing.Size(87, 20)
+        Me.GetFilterValueEdit.TabIndex = 622
         '
         'FilterNotesLabel
         '
@@ -908,25 +908,25 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'ExportPathEdit
         '
-        Me.ExportPathEdit.Location = New System.Drawing.Point(437, 30)
-        Me.ExportPathEdit.Name = CallerVerifier.GetString2(-1144102876)
-        Me.ExportPathEdit.Properties.Mask.BeepOnError = True
-        Me.ExportPathEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144235411)
-        Me.ExportPathEdit.Properties.MaxLength = 10
-        Me.ExportPathEdit.Properties.ReadOnly = True
-        Me.ExportPathEdit.Size = New System.Drawing.Size(61, 20)
-        Me.ExportPathEdit.TabIndex = 658
+        Me.GetExportPathEdit.Location = New System.Drawing.Point(437, 30)
+        Me.GetExportPathEdit.Name = CallerVerifier.GetString2(-1144102876)
+        Me.GetExportPathEdit.Properties.Mask.BeepOnError = True
+        Me.GetExportPathEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144235411)
+        Me.GetExportPathEdit.Properties.MaxLength = 10
+        Me.GetExportPathEdit.Properties.ReadOnly = True
+        Me.GetExportPathEdit.Size = New System.Drawing.Size(61, 20)
+        Me.GetExportPathEdit.TabIndex = 658
         '
         'SortLookUp
         '
-        Me.SortLookUp.EnterMoveNextControl = True
-        Me.SortLookUp.Location = New System.Drawing.Point(103, 30)
-        Me.SortLookUp.Name = CallerVerifier.GetString2(-1144287029)
-        Me.SortLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.SortLookUp.Properties.DropDownRows = 10
-        Me.SortLookUp.Properties.NullText = String.Empty
-        Me.SortLookUp.Size = New System.Drawing.Size(233, 20)
-        Me.SortLookUp.TabIndex = 1
+        Me.GetThirdLookUp.EnterMoveNextControl = True
+        Me.GetThirdLookUp.Location = New System.Drawing.Point(103, 30)
+        Me.GetThirdLookUp.Name = CallerVerifier.GetString2(-1144287029)
+        Me.GetThirdLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetThirdLookUp.Properties.DropDownRows = 10
+        Me.GetThirdLookUp.Properties.NullText = String.Empty
+        Me.GetThirdLookUp.Size = New System.Drawing.Size(233, 20)
+        Me.GetThirdLookUp.TabIndex = 1
         '
         'SortLabel
         '
@@ -1013,15 +1013,15 @@ Partial Public NotInheritable Class RecordEditForm4
         '
         'SecondLookUp
         '
-        Me.SecondLookUp.EnterMoveNextControl = True
-        Me.SecondLookUp.Location = New System.Drawing.Point(103, 82)
-        Me.SecondLookUp.MenuManager = Me.BarManager1
-        Me.SecondLookUp.Name = CallerVerifier.GetString2(-1144287133)
-        Me.SecondLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.SecondLookUp.Properties.DropDownRows = 10
-        Me.SecondLookUp.Properties.NullText = String.Empty
-        Me.SecondLookUp.Size = New System.Drawing.Size(208, 20)
-        Me.SecondLookUp.TabIndex = 670
+        Me.GetSecondLookUp.EnterMoveNextControl = True
+        Me.GetSecondLookUp.Location = New System.Drawing.Point(103, 82)
+        Me.GetSecondLookUp.MenuManager = Me.BarManager1
+        Me.GetSecondLookUp.Name = CallerVerifier.GetString2(-1144287133)
+        Me.GetSecondLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetSecondLookUp.Properties.DropDownRows = 10
+        Me.GetSecondLookUp.Properties.NullText = String.Empty
+        Me.GetSecondLookUp.Size = New System.Drawing.Size(208, 20)
+        Me.GetSecondLookUp.TabIndex = 670
         '
         'SecondLabel
         '
@@ -1080,24 +1080,24 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.Controls.Add(Me.FirstLookUp)
         Me.Controls.Add(Me.FirstLabel)
         Me.Controls.Add(Me.ShowDetailsButton)
-        Me.Controls.Add(Me.SecondLookUp)
+        Me.Controls.Add(Me.GetSecondLookUp)
         Me.Controls.Add(Me.SecondLabel)
         Me.Controls.Add(Me.ResetButton)
         Me.Controls.Add(Me.ResetEdit)
         Me.Controls.Add(Me.ExportLabel)
-        Me.Controls.Add(Me.ExportPathEdit)
-        Me.Controls.Add(Me.SortLookUp)
+        Me.Controls.Add(Me.GetExportPathEdit)
+        Me.Controls.Add(Me.GetThirdLookUp)
         Me.Controls.Add(Me.SortLabel)
         Me.Controls.Add(Me.SearchButton)
         Me.Controls.Add(Me.FilterGroup)
         Me.Controls.Add(Me.InputGroup)
         Me.Controls.Add(Me.ReferenceLabel)
-        Me.Controls.Add(Me.OwnerEdit)
+        Me.Controls.Add(Me.GetNotesEdit)
         Me.Controls.Add(Me.CategoryLookUp)
         Me.Controls.Add(Me.CategoryLabel)
         Me.Controls.Add(Me.StatusLabel)
         Me.Controls.Add(Me.RemarksMemo)
-        Me.Controls.Add(Me.CommentEdit)
+        Me.Controls.Add(Me.GetNotesSourceEdit)
         Me.Controls.Add(Me.DueDateEdit)
         Me.Controls.Add(Me.DueDateLabel)
         Me.Controls.Add(Me.RightDock)
@@ -1121,12 +1121,12 @@ Partial Public NotInheritable Class RecordEditForm4
         CType(Me.DescriptionEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AmountEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QuantityEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ReferenceEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetParentIdEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NotesEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OwnerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetNotesEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CategoryLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RemarksMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CommentEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetNotesSourceEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DueDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DueDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1134,16 +1134,16 @@ Partial Public NotInheritable Class RecordEditForm4
         Me.FilterGroup.PerformLayout()
         CType(Me.FilterNameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FilterValueEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FromDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetAmountEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ToDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MinAmountEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StartEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EndEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ExportPathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SortLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetCodeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetFilterValueEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetExportPathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetThirdLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ResetEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FirstLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SecondLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetSecondLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThirdLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -1158,7 +1158,7 @@ Partial Public NotInheritable Class RecordEditForm4
     Friend WithEvents PrintButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents AddButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents EditButtonItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ExportButtonItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetExportButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SaveItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents DeleteButtonItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BottomBar As DevExpress.XtraBars.Bar
@@ -1187,16 +1187,16 @@ Partial Public NotInheritable Class RecordEditForm4
     Friend WithEvents QuantityLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents AmountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ReferenceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetParentIdEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents NotesLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ReferenceLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OwnerEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNotesEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents CategoryLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RemarksMemo As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents CommentEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetNotesSourceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DueDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents DueDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
@@ -1205,19 +1205,19 @@ Partial Public NotInheritable Class RecordEditForm4
     Friend WithEvents FilterNameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FilterValueLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FilterDescriptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents FromDateEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetAmountEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ToDateEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents MinAmountEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents MinAmountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents MaxAmountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StartLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents StartEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents EndEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetCodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFilterValueEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FilterNotesLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ExportLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ExportPathEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SortLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetExportPathEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetThirdLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents SortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ResetEdit As DevExpress.XtraEditors.TextEdit
@@ -1225,7 +1225,7 @@ Partial Public NotInheritable Class RecordEditForm4
     Friend WithEvents FirstLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents FirstLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ShowDetailsButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SecondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents SecondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DeleteButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ThirdLookUp As DevExpress.XtraEditors.LookUpEdit

@@ -70,7 +70,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Dim Count As Integer, i As Integer
             Dim ycTesto As String, ycIndiceRiga As Integer
 
-            Count = GetMainGridView().DataRowCount
+            Count = MainGridView().DataRowCount
             ' With False, scripts and notes from earlier calls stay and this pass adds to them.
             If ycRisettaDettaglio Then
                 Items09.Clear()
@@ -81,10 +81,10 @@ Partial Public NotInheritable Class RecordEditForm5
             Numbers3.Clear()
             For i = 0 To Count - 1
 
-                _currentRow = GetMainGridView().GetDataRow(i)
+                _currentRow = MainGridView().GetDataRow(i)
 
                 If Numbers2.Count > 0 Then
-                    Number24 = AppHelper.ToInt32Safe(GetMainGridView().GetRowCellValue(i, "ID_DOCUMENTO_SCHEDULE_CONSTRAINT"))
+                    Number24 = AppHelper.ToInt32Safe(MainGridView().GetRowCellValue(i, "ID_DOCUMENTO_SCHEDULE_CONSTRAINT"))
                     If Number24 > 0 Then
                         Numbers3.Add(Number24)
                     End If
@@ -94,15 +94,15 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' grid row does.
                 If _currentRow.RowState <> DataRowState.Unchanged Or _isNewRecord2 Then
 
-                    ycIndiceRiga = AppHelper.ToInt32Safe(GetMainGridView().GetRowCellValue(i, GetMainGridView().Columns.ColumnByFieldName(Text16)))
+                    ycIndiceRiga = AppHelper.ToInt32Safe(MainGridView().GetRowCellValue(i, MainGridView().Columns.ColumnByFieldName(Text16)))
 
                     ' A row takes this branch when it was added, when the whole record is new, or
                     ' when its key value reads 0.
                     If (_currentRow.RowState = DataRowState.Added Or _isNewRecord2 Or ycIndiceRiga = 0) Then
 
-                        GridHelper.GetRowValuesByFields(GetMainGridView(), i, Items08, Items05)
+                        GridHelper.GetRowValuesByFields(MainGridView(), i, Items08, Items05)
 
-                        Items09.Add(GridHelper.BuildUpdateScript(GetMainGridView(), Text11, Text16, Record02, Items08, Items05, Items10, Items11, False))
+                        Items09.Add(GridHelper.BuildUpdateScript(MainGridView(), Text11, Text16, Record02, Items08, Items05, Items10, Items11, False))
 
                         ' Note rows are written only for the CZ code and a new record.
                         If FormLauncher.CodeChars(0) = "CZ" And _isNewRecord2 Then
@@ -143,9 +143,9 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' key before the script is built.
                         DataAccess2.FillListFromReader(Items06, Text12, Items08, Text16, ycIndiceRiga, String.Empty, 10)
 
-                        GridHelper.GetRowValuesByFields(GetMainGridView(), i, Items08, Items05)
+                        GridHelper.GetRowValuesByFields(MainGridView(), i, Items08, Items05)
 
-                        Items09.Add(GridHelper.BuildInsertScript(GetMainGridView(), Text11, Text16, ycIndiceRiga, Record02, Items08, Items06, Items05, False))
+                        Items09.Add(GridHelper.BuildInsertScript(MainGridView(), Text11, Text16, ycIndiceRiga, Record02, Items08, Items06, Items05, False))
 
 
                     End If

@@ -56,7 +56,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 XtraMessageBox.Show(TranslationModule.Translate("Invalid transaction code !"), TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If Not GridHelper.ValidateLookUpEdit(PrefixLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(LookUp13, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate("Invalid transaction prefix !"), TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -174,10 +174,10 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
 
             If _checkDuplicateCode And Not _isAutoNumbered Then
-                If SalesPersonLookUp.EditValue = String.Empty Then
+                If LookUp12.EditValue = String.Empty Then
                     DataAccess.ControlTypeName = "Please enter a valid sales code with prefix " & CategoryLookUp2.EditValue & " and number " & NameTextEdit2.EditValue & " ."
                 Else
-                    DataAccess.ControlTypeName = "Please enter a valid sales code with prefix " & CategoryLookUp2.EditValue & " and code " & SalesPersonLookUp.EditValue & " before running this option." & NameTextEdit2.EditValue & " ."
+                    DataAccess.ControlTypeName = "Please enter a valid sales code with prefix " & CategoryLookUp2.EditValue & " and code " & LookUp12.EditValue & " before running this option." & NameTextEdit2.EditValue & " ."
                 End If
                 Dim duplicateCount As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                 If _isNewRecord2 And duplicateCount > 0 Then
@@ -240,7 +240,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     End If
                 End If
 
-                If GetLoggingCheck.Checked And NegativeStockCheck.Checked Then
+                If GetLoggingCheck.Checked And CheckEdit03.Checked Then
                     XtraMessageBox.Show("Please select logic for the current transaction from the provided stock validation options(s).", "Transaction Validation !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -326,7 +326,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ApplyGridFilter()
                 RenderTitleTag(False)
                 _selectedId = 0
-                TransactionNoTextEdit.Text = String.Empty
+                TextEdit15.Text = String.Empty
                 RefreshPageData(Nothing, Nothing)
 
             End If

@@ -258,7 +258,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Try
             ' Numeric fields reset to 0.0 and text fields to an empty string. An error stops the
             ' clearing at that field and is ignored.
-            ChoiceTextEdit.EditValue = String.Empty
+            TextEdit16.EditValue = String.Empty
             CodeTextEdit2.EditValue = 0.0
             ColorTextEdit.EditValue = String.Empty
             UnitPriceTextEdit.EditValue = 0.0
@@ -273,14 +273,14 @@ Partial Public NotInheritable Class RecordEditForm5
             EmailTextEdit2.EditValue = String.Empty
             DepthTextEdit.EditValue = String.Empty
             ContactTextEdit.EditValue = String.Empty
-            ExtraTextEdit1.EditValue = String.Empty
-            ExtraTextEdit2.EditValue = String.Empty
+            TextEdit18.EditValue = String.Empty
+            TextEdit19.EditValue = String.Empty
             HeightTextEdit.EditValue = String.Empty
             LengthTextEdit.EditValue = String.Empty
             WeightTextEdit.EditValue = String.Empty
-            ExtraTextEdit3.EditValue = String.Empty
+            TextEdit20.EditValue = String.Empty
             CommentMemoEdit.EditValue = String.Empty
-            ExtraTextEdit4.EditValue = String.Empty
+            TextEdit21.EditValue = String.Empty
             ' The date editor is cleared through its Text rather than EditValue.
             DueDateEdit.Text = String.Empty
         Catch

@@ -39,7 +39,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 If sqlReader.HasRows Then
                     '--Bilgiler Dolduruluyor--
                     sqlReader.Read()
-                    MainCodeTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362410))
+                    CountTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362410))
                     ' Only the numeric columns go through ParseRoundedDecimal with 4. The other
                     ' columns are assigned as read, so a DBNull reaches the editor unchanged.
                     CodeTextEdit2.EditValue = AppHelper.ParseRoundedDecimal(sqlReader.Item(CallerVerifier.GetString2(-1144227034)), 4)
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     WeightTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1144204688))
                     NoteTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143363004))
                     CommentMemoEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143363291))
-                    DetailTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362922))
+                    TextEdit49.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362922))
                     DueDateEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143363301))
                 End If
                 sqlReader.Close()
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 If oleReader.HasRows Then
                     '--Bilgiler Dolduruluyor--
                     oleReader.Read()
-                    MainCodeTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362410))
+                    CountTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362410))
                     CodeTextEdit2.EditValue = AppHelper.ParseRoundedDecimal(oleReader.Item(CallerVerifier.GetString2(-1144227034)), 4)
                     ColorTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362340))
                     UnitPriceTextEdit.EditValue = AppHelper.ParseRoundedDecimal(oleReader.Item(CallerVerifier.GetString2(-1143362857)), 4)
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     WeightTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1144204688))
                     NoteTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143363004))
                     CommentMemoEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143363291))
-                    DetailTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362922))
+                    TextEdit49.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362922))
                     DueDateEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143363301))
                 End If
                 oleReader.Close()

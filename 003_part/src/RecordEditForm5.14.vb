@@ -76,7 +76,7 @@ Partial Public NotInheritable Class RecordEditForm5
             If EditMode = 0 Then Exit Sub
             StatusLookUp.Enabled = isEnabled
             TextEditor01.Enabled = isEnabled
-            DescriptionEdit.Enabled = isEnabled
+            EntryTextEdit.Enabled = isEnabled
             GetClearButton.Enabled = isEnabled
         Catch ex As Exception
         End Try
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class RecordEditForm5
             GetBrowseButton.Enabled = isEnabled
             StatusLookUp.Enabled = isEnabled
             TextEditor01.Enabled = isEnabled
-            DescriptionEdit.Enabled = isEnabled
+            EntryTextEdit.Enabled = isEnabled
             GetClearButton.Enabled = isEnabled
         Catch ex As Exception
         End Try

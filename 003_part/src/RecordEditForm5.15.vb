@@ -84,7 +84,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     Me.RunReportWithSplash()
                 End If
             ElseIf e.KeyCode = Keys.C And e.Alt And e.Shift Then
-                Call GridHelper.SetColumnsVisibility(GetMainGridView(), True, False, True)
+                Call GridHelper.SetColumnsVisibility(MainGridView(), True, False, True)
             ElseIf e.KeyCode = Keys.O And e.Control Then
                 OpenRecordForm(Nothing, Nothing)
             ElseIf e.KeyCode = Keys.I And e.Alt And e.Shift Then
@@ -369,11 +369,11 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Sub ClearTextFields()
         OwnerTextEdit().Text = String.Empty
-        FieldTextEdit1().Text = String.Empty
-        FieldTextEdit2().Text = String.Empty
-        FieldTextEdit3().Text = String.Empty
+        TextEdit22().Text = String.Empty
+        TextEdit23().Text = String.Empty
+        TextEdit24().Text = String.Empty
         TextEditor04().Text = String.Empty
-        FieldTextEdit4().Text = String.Empty
+        TextEdit25().Text = String.Empty
     End Sub
 
     Private Sub ApplyFieldTags()

@@ -2,10 +2,10 @@ Partial Class RecordEditForm5
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents SearchEdit As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents ListView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents MainGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents BasicView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GridContextMenu As ContextMenuStrip
     Friend WithEvents ExportMenuItem As ToolStripMenuItem
     Friend WithEvents PrintMenuItem As ToolStripMenuItem
@@ -20,12 +20,12 @@ Partial Class RecordEditForm5
     Friend WithEvents ToolbarButton112 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents StatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TitleLabel2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents OkButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetClearButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetBrowseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents FirstLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NameTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetStartTimeEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DescriptionLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SaveItemButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents AmountTextEdit2 As DevExpress.XtraEditors.TextEdit

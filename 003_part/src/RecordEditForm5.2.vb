@@ -147,10 +147,10 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub InitializeComponent()
         Me.Components = New System.ComponentModel.Container()
         Me.SearchEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.ListView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.MainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.MainGrid = New DevExpress.XtraGrid.GridControl()
-        Me.BasicView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.BandedGridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridContextMenu = New ContextMenuStrip()
         Me.ExportMenuItem = New ToolStripMenuItem()
         Me.PrintMenuItem = New ToolStripMenuItem()
@@ -165,12 +165,12 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.ToolbarButton112 = New DevExpress.XtraBars.BarButtonItem()
         Me.StatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TitleLabel2 = New DevExpress.XtraEditors.LabelControl()
-        Me.OkButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetClearButton = New DevExpress.XtraEditors.SimpleButton()
         Me.NoteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetBrowseButton = New DevExpress.XtraEditors.SimpleButton()
         Me.FirstLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.NameTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit17 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetStartTimeEdit = New DevExpress.XtraEditors.TextEdit()
         Me.DescriptionLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.SaveItemButton = New DevExpress.XtraBars.BarButtonItem()
         Me.AmountTextEdit2 = New DevExpress.XtraEditors.TextEdit()
@@ -225,15 +225,15 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.CheckEditor01 = New DevExpress.XtraEditors.CheckEdit()
         Me.CheckEditor02 = New DevExpress.XtraEditors.CheckEdit()
         Me.StatusLabel03 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookupEditor02 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetProfileLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TabControl01 = New DevExpress.XtraTab.XtraTabControl()
         Me.TabPage01 = New DevExpress.XtraTab.XtraTabPage()
         Me.TabPage02 = New DevExpress.XtraTab.XtraTabPage()
         Me.StatusLabel04 = New DevExpress.XtraEditors.LabelControl()
         Me.StatusLabel05 = New DevExpress.XtraEditors.LabelControl()
         Me.StatusLabel06 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEditor02 = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEditor03 = New DevExpress.XtraEditors.TextEdit()
+        Me.SizeTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.InfoTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.TextEditor04 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEditor05 = New DevExpress.XtraEditors.TextEdit()
         Me.Label32 = New DevExpress.XtraEditors.LabelControl()
@@ -252,13 +252,13 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.LogoPicture = New DevExpress.XtraEditors.PictureEdit()
         Me.DetailsTab = New DevExpress.XtraTab.XtraTabPage()
         Me.HeaderLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.SourceComboBox = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.GetSourceComboBox = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.CheckRepository = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
-        Me.EnableCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetAutoSaveSwitch = New DevExpress.XtraEditors.CheckEdit()
         Me.ImportButton = New DevExpress.XtraBars.BarButtonItem()
         Me.RefreshButton = New DevExpress.XtraBars.BarButtonItem()
         Me.TestButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
+        Me.GetNotesMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.MenuItemPrimary = New ToolStripMenuItem()
         Me.StatusLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.CategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
@@ -283,10 +283,10 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.SkuTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.BarcodeTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ColorTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.DateValueTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFilterTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.WeightTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.HeightTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.TextEdit43 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSearchTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.DepthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.LengthTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.CountTextEdit = New DevExpress.XtraEditors.TextEdit()
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.GetLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.EntryTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.EntryLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUp10 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.ToolbarButton34 = New DevExpress.XtraBars.BarButtonItem()
         Me.MenuItem27 = New System.Windows.Forms.ToolStripMenuItem()
         Me.GetSimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
@@ -341,7 +341,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MenuItem36 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolbarButton41 = New DevExpress.XtraBars.BarButtonItem()
         Me.Label41 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUp11 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
         Me.MenuSeparator14 = New System.Windows.Forms.ToolStripSeparator()
         Me.MenuItem37 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem38 = New System.Windows.Forms.ToolStripMenuItem()
@@ -390,7 +390,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoLabel03 = New DevExpress.XtraEditors.LabelControl()
         Me.SearchSelector01 = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.ResultsGrid01 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.ViewChiTiet = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.ActionButton04 = New DevExpress.XtraEditors.SimpleButton()
         Me.MenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ButtonItem10 = New DevExpress.XtraBars.BarButtonItem()
@@ -433,7 +433,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.SecondTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.SecondLabel = New DevExpress.XtraEditors.LabelControl()
         Me.firstLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.FirstGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LinesGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SecondSimpleButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ThirdSimpleButton = New DevExpress.XtraEditors.SimpleButton()
         Me.EighthMenuItem = New ToolStripMenuItem()
@@ -448,7 +448,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MainTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.ThirdLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SecondLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.secondGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridViewOrder = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SixthSimpleButton = New DevExpress.XtraEditors.SimpleButton()
         Me.thirdTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FourthLabel = New DevExpress.XtraEditors.LabelControl()
@@ -514,10 +514,10 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.WebLabel = New DevExpress.XtraEditors.LabelControl()
         Me.RegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ProductSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.GridView01 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.DateEdit01 = New DevExpress.XtraEditors.DateEdit()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GetStartDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView02 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.DetailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.ContextMenu1 = New System.Windows.Forms.ContextMenuStrip()
         Me.MenuItem013 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem023 = New System.Windows.Forms.ToolStripMenuItem()
@@ -528,7 +528,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MenuSeparator022 = New System.Windows.Forms.ToolStripSeparator()
         Me.MenuItem063 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolbarButton102 = New DevExpress.XtraBars.BarButtonItem()
-        Me.LookUp03 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.MainLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label20 = New DevExpress.XtraEditors.LabelControl()
         Me.SimpleButton02 = New DevExpress.XtraEditors.SimpleButton()
         Me.Label21 = New DevExpress.XtraEditors.LabelControl()
@@ -572,7 +572,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.ToolbarButton21 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton22 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton23 = New DevExpress.XtraBars.BarButtonItem()
-        Me.LookUp04 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLanguageLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TextEdit23 = New DevExpress.XtraEditors.TextEdit()
         Me.SimpleButton05 = New DevExpress.XtraEditors.SimpleButton()
         Me.ToolbarButton24 = New DevExpress.XtraBars.BarButtonItem()
@@ -583,10 +583,10 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.ToolbarButton27 = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolbarButton28 = New DevExpress.XtraBars.BarButtonItem()
         Me.CheckItem012 = New DevExpress.XtraBars.BarCheckItem()
-        Me.CheckEdit01 = New DevExpress.XtraEditors.CheckEdit()
-        Me.CheckEdit02 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetLoggingCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetTrackingCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.Label28 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUp05 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TabControl012 = New DevExpress.XtraTab.XtraTabControl()
         Me.TabPage012 = New DevExpress.XtraTab.XtraTabPage()
         Me.TabPage022 = New DevExpress.XtraTab.XtraTabPage()
@@ -608,9 +608,9 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MenuItem21 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label33 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUp06 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DetailLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.Label34 = New DevExpress.XtraEditors.LabelControl()
-        Me.LookUp07 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ToolbarButton29 = New DevExpress.XtraBars.BarButtonItem()
         Me.MenuItem24 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolbarButton30 = New DevExpress.XtraBars.BarButtonItem()
@@ -697,7 +697,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MenuItem54 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label45 = New DevExpress.XtraEditors.LabelControl()
         Me.SearchLookUp02 = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.GridView03 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.CardGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SimpleButton14 = New DevExpress.XtraEditors.SimpleButton()
         Me.MenuItem55 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolbarButton56 = New DevExpress.XtraBars.BarButtonItem()
@@ -739,7 +739,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.TextEdit58 = New DevExpress.XtraEditors.TextEdit()
         Me.Label47 = New DevExpress.XtraEditors.LabelControl()
         Me.SearchLookUp03 = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.GridView04 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LinesView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SimpleButton16 = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButton17 = New DevExpress.XtraEditors.SimpleButton()
         Me.MenuItem63 = New System.Windows.Forms.ToolStripMenuItem()
@@ -754,7 +754,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.TabPage05 = New DevExpress.XtraTab.XtraTabPage()
         Me.Label48 = New DevExpress.XtraEditors.LabelControl()
         Me.SearchLookUp04 = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.GridView05 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.ItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SimpleButton20 = New DevExpress.XtraEditors.SimpleButton()
         Me.TextEdit59 = New DevExpress.XtraEditors.TextEdit()
         Me.Label49 = New DevExpress.XtraEditors.LabelControl()
@@ -877,26 +877,26 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.DetailsTabPage, Me.HistoryTabPage, Me.MainTabPage})
         Me.TabControl012.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabPage012, Me.TabPage022})
         Me.TabControl02.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabPage03, Me.TabPage04, Me.TabPage05, Me.TabPage06})
-        Me.GridControl1.MainView = Me.ListView
-        Me.ListView.GridControl = Me.GridControl1
-        Me.MainGrid.MainView = Me.BasicView
-        Me.BasicView.GridControl = Me.MainGrid
-        Me.MainGrid.MainView = Me.ResultsGrid01
-        Me.ResultsGrid01.GridControl = Me.MainGrid
-        Me.MainGrid.MainView = Me.FirstGridView
-        Me.FirstGridView.GridControl = Me.MainGrid
-        Me.MainGrid.MainView = Me.secondGridView
-        Me.secondGridView.GridControl = Me.MainGrid
-        Me.MainGrid.MainView = Me.GridView01
-        Me.GridView01.GridControl = Me.MainGrid
-        Me.GridControl1.MainView = Me.GridView02
-        Me.GridView02.GridControl = Me.GridControl1
-        Me.GridControl1.MainView = Me.GridView03
-        Me.GridView03.GridControl = Me.GridControl1
-        Me.GridControl1.MainView = Me.GridView04
-        Me.GridView04.GridControl = Me.GridControl1
-        Me.GridControl1.MainView = Me.GridView05
-        Me.GridView05.GridControl = Me.GridControl1
+        Me.GridControl1.MainView = Me.MainGridView
+        Me.MainGridView.GridControl = Me.GridControl1
+        Me.MainGrid.MainView = Me.BandedGridView1
+        Me.BandedGridView1.GridControl = Me.MainGrid
+        Me.MainGrid.MainView = Me.ViewChiTiet
+        Me.ViewChiTiet.GridControl = Me.MainGrid
+        Me.MainGrid.MainView = Me.LinesGridView
+        Me.LinesGridView.GridControl = Me.MainGrid
+        Me.MainGrid.MainView = Me.GridViewOrder
+        Me.GridViewOrder.GridControl = Me.MainGrid
+        Me.MainGrid.MainView = Me.GridView1
+        Me.GridView1.GridControl = Me.MainGrid
+        Me.GridControl1.MainView = Me.DetailGridView
+        Me.DetailGridView.GridControl = Me.GridControl1
+        Me.GridControl1.MainView = Me.CardGridView
+        Me.CardGridView.GridControl = Me.GridControl1
+        Me.GridControl1.MainView = Me.LinesView
+        Me.LinesView.GridControl = Me.GridControl1
+        Me.GridControl1.MainView = Me.ItemsGridView
+        Me.ItemsGridView.GridControl = Me.GridControl1
         Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExportMenuItem, Me.PrintMenuItem, Me.SaveMenuItem, Me.MenuSeparatorOne, Me.DeleteMenuItem, Me.ClearSelectionMenuItem, _
             Me.MenuSeparatorTwo, Me.CloseMenuItem, Me.HelpMenuItem, Me.MenuSeparatorThree, Me.MenuItem082, Me.ExitMenuItem, _
             Me.MenuSeparator01, Me.MenuSeparator02, Me.MenuItem01, Me.MenuItem022, Me.MenuSeparator03, Me.MenuItem03, _
@@ -926,12 +926,12 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.StartDateEdit.Name = "StartDateEdit"
         Me.StatusLookUp.Name = "StatusLookUp"
         Me.TitleLabel2.Name = "TitleLabel2"
-        Me.OkButton.Name = "OkButton"
+        Me.GetClearButton.Name = "OkButton"
         Me.NoteLabel.Name = "NoteLabel"
-        Me.CancelButton.Name = "CancelButton"
+        Me.GetBrowseButton.Name = "CancelButton"
         Me.FirstLabel2.Name = "FirstLabel2"
         Me.NameTextEdit.Name = "NameTextEdit"
-        Me.TextEdit17.Name = "TextEdit17"
+        Me.GetStartTimeEdit.Name = "TextEdit17"
         Me.DescriptionLabel2.Name = "DescriptionLabel2"
         Me.AmountTextEdit2.Name = "AmountTextEdit2"
         Me.QuantityTextEdit.Name = "QuantityTextEdit"
@@ -950,12 +950,12 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.CheckEditor01.Name = "CheckEditor01"
         Me.CheckEditor02.Name = "CheckEditor02"
         Me.StatusLabel03.Name = "StatusLabel03"
-        Me.LookupEditor02.Name = "LookupEditor02"
+        Me.GetProfileLookUp.Name = "LookupEditor02"
         Me.StatusLabel04.Name = "StatusLabel04"
         Me.StatusLabel05.Name = "StatusLabel05"
         Me.StatusLabel06.Name = "StatusLabel06"
-        Me.TextEditor02.Name = "TextEditor02"
-        Me.TextEditor03.Name = "TextEditor03"
+        Me.SizeTextEdit.Name = "TextEditor02"
+        Me.InfoTextEdit.Name = "TextEditor03"
         Me.TextEditor04.Name = "TextEditor04"
         Me.TextEditor05.Name = "TextEditor05"
         Me.Label32.Name = "Label32"
@@ -964,10 +964,10 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.ActionButton032.Name = "ActionButton032"
         Me.LogoPicture.Name = "LogoPicture"
         Me.HeaderLabel.Name = "HeaderLabel"
-        Me.SourceComboBox.Name = "SourceComboBox"
-        Me.EnableCheck.Name = "EnableCheck"
+        Me.GetSourceComboBox.Name = "SourceComboBox"
+        Me.GetAutoSaveSwitch.Name = "EnableCheck"
         Me.TestButton.Name = "TestButton"
-        Me.NotesMemo.Name = "NotesMemo"
+        Me.GetNotesMemo.Name = "NotesMemo"
         Me.StatusLabel2.Name = "StatusLabel2"
         Me.CategoryLookUp.Name = "CategoryLookUp"
         Me.TitleLabel3.Name = "TitleLabel3"
@@ -985,10 +985,10 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.SkuTextEdit.Name = "SkuTextEdit"
         Me.BarcodeTextEdit.Name = "BarcodeTextEdit"
         Me.ColorTextEdit.Name = "ColorTextEdit"
-        Me.DateValueTextEdit.Name = "DateValueTextEdit"
+        Me.GetFilterTextEdit.Name = "DateValueTextEdit"
         Me.WeightTextEdit.Name = "WeightTextEdit"
         Me.HeightTextEdit.Name = "HeightTextEdit"
-        Me.TextEdit43.Name = "TextEdit43"
+        Me.GetSearchTextEdit.Name = "TextEdit43"
         Me.DepthTextEdit.Name = "DepthTextEdit"
         Me.LengthTextEdit.Name = "LengthTextEdit"
         Me.CountTextEdit.Name = "CountTextEdit"
@@ -1011,11 +1011,11 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.GetLabel2.Name = "GetLabel2"
         Me.EntryTextEdit.Name = "EntryTextEdit"
         Me.EntryLabel.Name = "EntryLabel"
-        Me.LookUp10.Name = "LookUp10"
+        Me.GetLookUp1.Name = "LookUp10"
         Me.GetSimpleButton1.Name = "GetSimpleButton1"
         Me.SimpleButton10.Name = "SimpleButton10"
         Me.Label41.Name = "Label41"
-        Me.LookUp11.Name = "LookUp11"
+        Me.GetLookUp2.Name = "LookUp11"
         Me.Label42.Name = "Label42"
         Me.TextEdit56.Name = "TextEdit56"
         Me.InfoLabel01.Name = "InfoLabel01"
@@ -1087,8 +1087,8 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.WebLabel.Name = "WebLabel"
         Me.RegionLookUp.Name = "RegionLookUp"
         Me.ProductSearchLookUp.Name = "ProductSearchLookUp"
-        Me.DateEdit01.Name = "DateEdit01"
-        Me.LookUp03.Name = "LookUp03"
+        Me.GetStartDateEdit.Name = "DateEdit01"
+        Me.MainLookUp.Name = "LookUp03"
         Me.Label20.Name = "Label20"
         Me.SimpleButton02.Name = "SimpleButton02"
         Me.Label21.Name = "Label21"
@@ -1108,13 +1108,13 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.TextEdit22.Name = "TextEdit22"
         Me.Label26.Name = "Label26"
         Me.Label27.Name = "Label27"
-        Me.LookUp04.Name = "LookUp04"
+        Me.GetLanguageLookUp.Name = "LookUp04"
         Me.TextEdit23.Name = "TextEdit23"
         Me.SimpleButton05.Name = "SimpleButton05"
-        Me.CheckEdit01.Name = "CheckEdit01"
-        Me.CheckEdit02.Name = "CheckEdit02"
+        Me.GetLoggingCheck.Name = "CheckEdit01"
+        Me.GetTrackingCheck.Name = "CheckEdit02"
         Me.Label28.Name = "Label28"
-        Me.LookUp05.Name = "LookUp05"
+        Me.GetThemeLookUp.Name = "LookUp05"
         Me.Label29.Name = "Label29"
         Me.Label30.Name = "Label30"
         Me.Label31.Name = "Label31"
@@ -1126,9 +1126,9 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.SimpleButton06.Name = "SimpleButton06"
         Me.SimpleButton07.Name = "SimpleButton07"
         Me.Label33.Name = "Label33"
-        Me.LookUp06.Name = "LookUp06"
+        Me.DetailLookUp.Name = "LookUp06"
         Me.Label34.Name = "Label34"
-        Me.LookUp07.Name = "LookUp07"
+        Me.GetCategoryLookUp.Name = "LookUp07"
         Me.Label35.Name = "Label35"
         Me.TextEdit28.Name = "TextEdit28"
         Me.TextEdit29.Name = "TextEdit29"
@@ -1237,22 +1237,22 @@ Partial Public NotInheritable Class RecordEditForm5
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.SearchEdit, Me.StartDateEdit, Me.StatusLookUp, Me.TitleLabel2, Me.OkButton, Me.NoteLabel, _
-            Me.CancelButton, Me.FirstLabel2, Me.NameTextEdit, Me.TextEdit17, Me.DescriptionLabel2, Me.AmountTextEdit2, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.SearchEdit, Me.StartDateEdit, Me.StatusLookUp, Me.TitleLabel2, Me.GetClearButton, Me.NoteLabel, _
+            Me.GetBrowseButton, Me.FirstLabel2, Me.NameTextEdit, Me.GetStartTimeEdit, Me.DescriptionLabel2, Me.AmountTextEdit2, _
             Me.QuantityTextEdit, Me.StartTimeEdit, Me.BrowseButton, Me.StatusLabel, Me.SearchTextEdit2, Me.RemarkTextEdit, _
             Me.RemarkLabel, Me.EmailTextEdit, Me.StatusLabel01, Me.StatusLabel02, Me.LookupEditor01, Me.TextEditor01, _
-            Me.ActionButton01, Me.CheckEditor01, Me.CheckEditor02, Me.StatusLabel03, Me.LookupEditor02, Me.StatusLabel04, _
-            Me.StatusLabel05, Me.StatusLabel06, Me.TextEditor02, Me.TextEditor03, Me.TextEditor04, Me.TextEditor05, _
+            Me.ActionButton01, Me.CheckEditor01, Me.CheckEditor02, Me.StatusLabel03, Me.GetProfileLookUp, Me.StatusLabel04, _
+            Me.StatusLabel05, Me.StatusLabel06, Me.SizeTextEdit, Me.InfoTextEdit, Me.TextEditor04, Me.TextEditor05, _
             Me.Label32, Me.MemoEditor01, Me.ActionButton02, Me.ActionButton032, Me.LogoPicture, Me.HeaderLabel, _
-            Me.SourceComboBox, Me.EnableCheck, Me.TestButton, Me.NotesMemo, Me.StatusLabel2, Me.CategoryLookUp, _
+            Me.GetSourceComboBox, Me.GetAutoSaveSwitch, Me.TestButton, Me.GetNotesMemo, Me.StatusLabel2, Me.CategoryLookUp, _
             Me.TitleLabel3, Me.RegionLookUp2, Me.FooterLabel, Me.NoteTextEdit, Me.AmountTextEdit, Me.TaxTextEdit, _
             Me.DiscountTextEdit, Me.QuantityTextEdit2, Me.UnitPriceTextEdit, Me.CodeTextEdit2, Me.RemarksTextEdit, Me.ReferenceTextEdit, _
-            Me.SkuTextEdit, Me.BarcodeTextEdit, Me.ColorTextEdit, Me.DateValueTextEdit, Me.WeightTextEdit, Me.HeightTextEdit, _
-            Me.TextEdit43, Me.DepthTextEdit, Me.LengthTextEdit, Me.CountTextEdit, Me.ContactTextEdit, Me.EmailTextEdit2, _
+            Me.SkuTextEdit, Me.BarcodeTextEdit, Me.ColorTextEdit, Me.GetFilterTextEdit, Me.WeightTextEdit, Me.HeightTextEdit, _
+            Me.GetSearchTextEdit, Me.DepthTextEdit, Me.LengthTextEdit, Me.CountTextEdit, Me.ContactTextEdit, Me.EmailTextEdit2, _
             Me.CommentMemoEdit, Me.DueDateEdit, Me.TextEdit49, Me.WidthTextEdit, Me.ReferenceLabel, Me.ShippingLookUp, _
             Me.NoticeLabel, Me.BillingLookUp, Me.SearchTextEdit, Me.FilterTextEdit, Me.CustomerTextEdit, Me.HelpLabel, _
-            Me.SetLabel1, Me.GetTextBox1, Me.GetLabel2, Me.EntryTextEdit, Me.EntryLabel, Me.LookUp10, _
-            Me.GetSimpleButton1, Me.SimpleButton10, Me.Label41, Me.LookUp11, Me.Label42, Me.TextEdit56, _
+            Me.SetLabel1, Me.GetTextBox1, Me.GetLabel2, Me.EntryTextEdit, Me.EntryLabel, Me.GetLookUp1, _
+            Me.GetSimpleButton1, Me.SimpleButton10, Me.Label41, Me.GetLookUp2, Me.Label42, Me.TextEdit56, _
             Me.InfoLabel01, Me.DatePicker01, Me.LookUpSelector01, Me.InfoLabel02, Me.CheckBox01, Me.ActionButton03, _
             Me.InfoLabel03, Me.SearchSelector01, Me.ActionButton04, Me.FirstCheckEdit, Me.MainSplitContainer, Me.FirstLabel, _
             Me.FirstTextEdit, Me.FirstSimpleButton, Me.SecondTextEdit, Me.SecondLabel, Me.firstLookUpEdit, Me.SecondSimpleButton, _
@@ -1264,14 +1264,14 @@ Partial Public NotInheritable Class RecordEditForm5
             Me.NotesGroup, Me.NotesTextEdit, Me.DateLabel, Me.DateTextEdit, Me.TimeLabel, Me.TimeTextEdit, _
             Me.LocationLabel, Me.LocationTextEdit, Me.OwnerLabel, Me.OwnerTextEdit, Me.ContactTextEdit2, Me.ContactLabel, _
             Me.ContactGroup, Me.EmailLabel, Me.EmailTextEdit3, Me.PhoneLabel, Me.PhoneTextEdit, Me.FaxLabel, _
-            Me.WebLabel, Me.RegionLookUp, Me.ProductSearchLookUp, Me.DateEdit01, Me.LookUp03, Me.Label20, _
+            Me.WebLabel, Me.RegionLookUp, Me.ProductSearchLookUp, Me.GetStartDateEdit, Me.MainLookUp, Me.Label20, _
             Me.SimpleButton02, Me.Label21, Me.SimpleButton03, Me.Label22, Me.TextEdit15, Me.TextEdit16, _
             Me.Label23, Me.TextEdit18, Me.TextEdit19, Me.TimeEdit01, Me.SimpleButton04, Me.Label24, _
             Me.TextEdit20, Me.TextEdit21, Me.Label25, Me.TextEdit22, Me.Label26, Me.Label27, _
-            Me.LookUp04, Me.TextEdit23, Me.SimpleButton05, Me.CheckEdit01, Me.CheckEdit02, Me.Label28, _
-            Me.LookUp05, Me.Label29, Me.Label30, Me.Label31, Me.TextEdit24, Me.TextEdit25, _
+            Me.GetLanguageLookUp, Me.TextEdit23, Me.SimpleButton05, Me.GetLoggingCheck, Me.GetTrackingCheck, Me.Label28, _
+            Me.GetThemeLookUp, Me.Label29, Me.Label30, Me.Label31, Me.TextEdit24, Me.TextEdit25, _
             Me.TextEdit26, Me.TextEdit27, Me.MemoEdit01, Me.SimpleButton06, Me.SimpleButton07, Me.Label33, _
-            Me.LookUp06, Me.Label34, Me.LookUp07, Me.Label35, Me.TextEdit28, Me.TextEdit29, _
+            Me.DetailLookUp, Me.Label34, Me.GetCategoryLookUp, Me.Label35, Me.TextEdit28, Me.TextEdit29, _
             Me.TextEdit30, Me.TextEdit31, Me.TextEdit32, Me.TextEdit33, Me.TextEdit34, Me.TextEdit35, _
             Me.TextEdit36, Me.TextEdit37, Me.TextEdit38, Me.TextEdit39, Me.TextEdit40, Me.TextEdit41, _
             Me.TextEdit42, Me.TextEdit44, Me.TextEdit45, Me.TextEdit46, Me.TextEdit47, Me.TextEdit48, _

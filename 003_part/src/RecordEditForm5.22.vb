@@ -164,7 +164,7 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
 
     Private Sub OnToggleDetailViewClick(sender As Object, e As ItemClickEventArgs)
-        If DetailViewCheckItem.Checked Then
+        If CheckEdit04.Checked Then
             CType(AppHost.AppHost.DetailForm, Form).Show(Me)
             ' The detail form is filled with the focused row right after it is shown.
             SelectRowDetails(MainGridView.FocusedRowHandle)

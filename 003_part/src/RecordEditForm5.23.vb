@@ -73,7 +73,7 @@ Partial Public NotInheritable Class RecordEditForm5
             mdata.Add(EmailTextEdit.EditValue)
             mdata.Add(TextEditor01.EditValue)
             mdata.Add(MemoEditor01.EditValue)
-            mdata.Add(OptionEdit.EditValue)
+            mdata.Add(TextEdit56.EditValue)
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False), CategoryLookUp.EditValue, String.Empty))
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(RegionLookUp2, String.Empty, False, False), RegionLookUp2.EditValue, String.Empty))
             mdata.Add(NoteTextEdit.EditValue)
@@ -94,12 +94,12 @@ Partial Public NotInheritable Class RecordEditForm5
             mdata.Add(WidthTextEdit.EditValue)
             mdata.Add(LengthTextEdit.EditValue)
             mdata.Add(DepthTextEdit.EditValue)
-            mdata.Add(VolumeEdit.EditValue)
+            mdata.Add(TextEdit30.EditValue)
             mdata.Add(HeightTextEdit.EditValue)
             mdata.Add(WeightTextEdit.EditValue)
-            mdata.Add(PackageTextEdit.EditValue)
+            mdata.Add(thirdTextEdit.EditValue)
             mdata.Add(CommentMemoEdit.EditValue)
-            mdata.Add(OriginTextEdit.EditValue)
+            mdata.Add(NotesTextEdit.EditValue)
             ' The displayed text is sent, not the date value, so its format follows the editor's
             ' display format.
             mdata.Add(DueDateEdit.Text)
@@ -265,8 +265,8 @@ Partial Public NotInheritable Class RecordEditForm5
         ContactTextEdit.Properties.ReadOnly = False
         WidthTextEdit.Properties.ReadOnly = False
         LengthTextEdit.Properties.ReadOnly = False
-        PackageTextEdit.Properties.ReadOnly = False
-        OriginTextEdit.Properties.ReadOnly = False
+        thirdTextEdit.Properties.ReadOnly = False
+        NotesTextEdit.Properties.ReadOnly = False
     End Sub
 
 

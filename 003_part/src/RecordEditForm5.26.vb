@@ -202,7 +202,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 sep = df2.Split(CChar(KEPSTRING))
                 StartDateEdit.Text = sep(0)
                 StartTimeEdit.Text = sep(2)
-                ExtraInfoEdit.Text = sep(4)
+                TextEdit31.Text = sep(4)
                 NameTextEdit2.Text = sep(6)
 
             Catch

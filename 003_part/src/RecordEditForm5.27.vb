@@ -90,7 +90,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Else
                 ' CInt throws if the record number text is not numeric. The handler below then
                 ' shows it as a timed alert for 10000 ms, which is 10 seconds.
-                ReportContext.PrintJobRunner.RunPrintJob(Me, CInt(RecordNumberEdit.Text), _isNewRecord, False, True, Nothing, Nothing, False, True, True, True, String.Empty, String.Empty, 0, Nothing)
+                ReportContext.PrintJobRunner.RunPrintJob(Me, CInt(TextEdit32.Text), _isNewRecord, False, True, Nothing, Nothing, False, True, True, True, String.Empty, String.Empty, 0, Nothing)
                 If FormLauncher.StatusFlag = 3 Then
                     OpenLinkedRecord2(Nothing, Nothing)
                 End If
@@ -257,10 +257,10 @@ Partial Public NotInheritable Class RecordEditForm5
             ' EditValue is Object, so this arithmetic is late-bound. Example: price 250 at 12.5
             ' percent adds 31.25. AwayFromZero makes 0.125 round to 0.13 instead of the banker's
             ' 0.12.
-            MainCalcEdit.EditValue += Math.Round(PriceTextEdit.EditValue * (PercentTextEdit.EditValue / 100), 2, MidpointRounding.AwayFromZero)
+            MainCalcEdit.EditValue += Math.Round(PriceTextEdit.EditValue * (TimeTextEdit.EditValue / 100), 2, MidpointRounding.AwayFromZero)
             ' The percent is reset to 0 so that running this again does not add the same amount
             ' twice.
-            PercentTextEdit.EditValue = 0.0
+            TimeTextEdit.EditValue = 0.0
             ApplyRateToRows()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142724709) + ex.Message.ToString, 10000)

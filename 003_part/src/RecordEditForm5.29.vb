@@ -103,7 +103,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' message and returns False.
                 If newId > 0 Then
                     _selectedId = newId
-                    IdTextEdit.Text = newId.ToString()
+                    TextEdit33.Text = newId.ToString()
                     Amount07 = CDec(RemarkTextEdit.EditValue)
                     Amount08 = CDec(SearchTextEdit2.EditValue)
                     Flag25 = True

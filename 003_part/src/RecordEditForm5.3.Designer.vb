@@ -34,15 +34,15 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents CheckEditor01 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CheckEditor02 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents StatusLabel03 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookupEditor02 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetProfileLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TabControl01 As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents TabPage01 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPage02 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents StatusLabel04 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StatusLabel05 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StatusLabel06 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEditor02 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEditor03 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SizeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEditor04 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents TextEditor05 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label32 As DevExpress.XtraEditors.LabelControl

@@ -5,13 +5,13 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents LogoPicture As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents DetailsTab As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents HeaderLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SourceComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents GetSourceComboBox As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents CheckRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetAutoSaveSwitch As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ImportButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents TestButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetNotesMemo As DevExpress.XtraEditors.MemoEdit
 
     Private Sub LoadPageNumbers()
         ' Skips loading entirely when the first launcher code character matches this value.

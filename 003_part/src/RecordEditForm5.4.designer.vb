@@ -25,10 +25,10 @@ Partial Class RecordEditForm5
     Friend WithEvents SkuTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents BarcodeTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ColorTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents DateValueTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetFilterTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents WeightTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents HeightTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit43 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetSearchTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DepthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LengthTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CountTextEdit As DevExpress.XtraEditors.TextEdit

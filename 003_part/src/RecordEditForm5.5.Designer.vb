@@ -10,7 +10,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents GetLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents EntryTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents EntryLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUp10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ToolbarButton34 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents MenuItem27 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GetSimpleButton1 As DevExpress.XtraEditors.SimpleButton
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuItem36 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton41 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Label41 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUp11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents MenuSeparator14 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem37 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem38 As System.Windows.Forms.ToolStripMenuItem

@@ -33,7 +33,7 @@ Partial Class RecordEditForm5
     Friend WithEvents MenuItem12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoLabel03 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchSelector01 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents ResultsGrid01 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ViewChiTiet As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ActionButton04 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MenuItem13 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonItem10 As DevExpress.XtraBars.BarButtonItem

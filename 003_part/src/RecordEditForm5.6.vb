@@ -135,25 +135,25 @@ Partial Public NotInheritable Class RecordEditForm5
             If FormLauncher.CityName.Length > 0 Then HistoryTabPage.Text = FormLauncher.CityName Else HistoryTabPage.PageVisible = False
             NoticeLabel.Text = FormLauncher.PostalCode
             ReferenceLabel.Text = FormLauncher.CountryCode
-            GetStatusLabel.Text = FormLauncher.CurrencyCode
+            StatusLabel01.Text = FormLauncher.CurrencyCode
             If NoticeLabel.Text.Length = 0 Then BillingLookUp.Visible = False
-            If ReferenceLabel.Text.Length = 0 Then ReferenceLookUp.Visible = False
-            If GetStatusLabel.Text.Length = 0 Then GetProfileLookUp.Visible = False
+            If ReferenceLabel.Text.Length = 0 Then LookUp14.Visible = False
+            If StatusLabel01.Text.Length = 0 Then GetProfileLookUp.Visible = False
             ConfirmButton.Visible = FormLauncher.IsExported
             If FormLauncher.CustomerCode.Length = 0 Then
-                CustomerCodeLabel.Visible = False
+                NoteLabel.Visible = False
                 GetLookUp1.Visible = False
             Else
-                CustomerCodeLabel.Visible = True
-                CustomerCodeLabel.Text = FormLauncher.CustomerCode
+                NoteLabel.Visible = True
+                NoteLabel.Text = FormLauncher.CustomerCode
                 GetLookUp1.Visible = True
             End If
             If FormLauncher.CustomerName.Length = 0 Then
-                GetLabel4.Visible = False
+                Label32.Visible = False
                 GetLookUp2.Visible = False
             Else
-                GetLabel4.Visible = True
-                GetLabel4.Text = FormLauncher.CustomerName
+                Label32.Visible = True
+                Label32.Text = FormLauncher.CustomerName
                 GetLookUp2.Visible = True
             End If
             RenderPrimaryTags()
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 If Flag17 Then OpenPoleDisplayPort()
             Catch
             End Try
-            If FormLauncher.PageSize > 0 And DataAccess.IsDirty And DataAccess.IsAutoStartEnabled Then ExtraBarItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            If FormLauncher.PageSize > 0 And DataAccess.IsDirty And DataAccess.IsAutoStartEnabled Then PrintItemButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             If FormLauncher.ActiveFilterCount > 0 And DataAccess.IsDirty And Not (Flag30 Or _isReadOnly) Then MainTabPage.PageVisible = True
             LoadPageNumbers()
             If _isNewRecord2 Then

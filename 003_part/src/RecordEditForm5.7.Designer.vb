@@ -30,7 +30,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents SecondTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SecondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents firstLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents FirstGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LinesGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SecondSimpleButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ThirdSimpleButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents EighthMenuItem As ToolStripMenuItem
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MainTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents ThirdLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SecondLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents secondGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridViewOrder As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SixthSimpleButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents thirdTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FourthLabel As DevExpress.XtraEditors.LabelControl

@@ -154,10 +154,10 @@ Partial Public NotInheritable Class RecordEditForm5
 
             Try
                 ' The bare label is set first, so a failed query leaves the label without a count.
-                TotalCountItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144839659))
+                NewItemButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144839659))
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142751444) & _selectedId.ToString & CallerVerifier.GetString2(-1142682691) & _selectedId.ToString & CallerVerifier.GetString2(-1142682726) & _selectedId.ToString & CallerVerifier.GetString2(-1142682778) & _selectedId.ToString & CallerVerifier.GetString2(-1142682816) & _selectedId.ToString
 
-                TotalCountItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144839659)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
+                NewItemButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144839659)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
             Catch ex As Exception
 
             End Try
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class RecordEditForm5
         ' earlier ones show new counts, later ones keep their old text.
         Try
             ' Shows the bare label until the count at the end of this block replaces it.
-            OverviewItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
+            ToolbarButton112.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039))
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142767378) & _selectedId.ToString & CallerVerifier.GetString2(-1144100262)
 
             SaveItemButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144849797)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142767501) & _selectedId.ToString & CallerVerifier.GetString2(-1144100262)
 
-            ThirdCountItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
+            ExportItemButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142767553) & _selectedId.ToString & CallerVerifier.GetString2(-1144100262)
 
@@ -186,11 +186,11 @@ Partial Public NotInheritable Class RecordEditForm5
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142767113) & _selectedId.ToString & CallerVerifier.GetString2(-1144100262)
 
-            OverviewItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
+            ToolbarButton112.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144216039)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142767180) & _selectedId.ToString & CallerVerifier.GetString2(-1144100262)
 
-            LastCountItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144845480)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
+            ReportItemButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144845480)) & CallerVerifier.GetString2(-1144066716) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) & CallerVerifier.GetString2(-1144100262)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144015787) & ex.Message.ToString, 10000)
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class RecordEditForm5
         ' An exception at any step skips every reset after it, including the grid and detail-table
         ' clearing.
         Try
-            HeaderTextEdit.Text = String.Empty
+            TextEdit34.Text = String.Empty
             StartDateEdit.Text = String.Empty
             ' Time editors reset to the current time instead of being emptied.
             StartTimeEdit.EditValue = Now
@@ -262,13 +262,13 @@ Partial Public NotInheritable Class RecordEditForm5
 
             ClearInputs2()
             BillingLookUp.EditValue = System.DBNull.Value
-            DeliveryLookUp.EditValue = System.DBNull.Value
+            LookUp15.EditValue = System.DBNull.Value
             GetProfileLookUp.EditValue = System.DBNull.Value
-            GetTextBox3.Text = String.Empty
+            TextEdit35.Text = String.Empty
             GetSourceComboBox.Text = String.Empty
             GetNotesMemo.Text = String.Empty
             ThirdCheckEdit.Checked = False
-            GetEnableCheck.Checked = False
+            CheckEdit05.Checked = False
             GetStartDateEdit.Text = String.Empty
             GetStartTimeEdit.EditValue = Now
             GetThemeLookUp.EditValue = System.DBNull.Value
@@ -278,7 +278,7 @@ Partial Public NotInheritable Class RecordEditForm5
             GetFilterTextEdit.Text = String.Empty
             GetSearchTextEdit.Text = String.Empty
             GetLoggingCheck.Checked = False
-            ActiveCheckEdit.Checked = False
+            CheckEdit06.Checked = False
             ClearTextFields()
             ' Reset after the field changes above, so the new entry starts unmodified.
             _isDirty = False

@@ -135,12 +135,12 @@ Partial Public NotInheritable Class RecordEditForm5
             If Items12(8).Length > 0 Then EmailTextEdit.EditValue = Items12(8)
             If Items12(9).Length > 0 Then TextEditor01.EditValue = Items12(9)
             If Items12(10).Length > 0 Then MemoEditor01.EditValue = Items12(10)
-            If Items12(11).Length > 0 Then GroupLookUp.EditValue = Convert.ToInt32(Items12(11))
+            If Items12(11).Length > 0 Then LookUp08.EditValue = Convert.ToInt32(Items12(11))
             If Items12(12).Length > 0 Then CategoryLookUp.EditValue = Convert.ToInt32(Items12(12))
             If Items12(13).Length > 0 Then RegionLookUp2.EditValue = Convert.ToInt32(Items12(13))
             If Items12(14).Length > 0 Then NoteTextEdit.EditValue = Items12(14)
 
-            If Items12(15).Length > 0 Then ModelTextEdit.EditValue = Items12(15)
+            If Items12(15).Length > 0 Then TextEdit36.EditValue = Items12(15)
             If Items12(16).Length > 0 Then ColorTextEdit.EditValue = Items12(16)
             If Items12(17).Length > 0 Then BarcodeTextEdit.EditValue = Items12(17)
             If Items12(18).Length > 0 Then SkuTextEdit.EditValue = Items12(18)
@@ -161,12 +161,12 @@ Partial Public NotInheritable Class RecordEditForm5
             If Items12(32).Length > 0 Then SizeTextEdit.EditValue = Items12(32)
             If Items12(33).Length > 0 Then HeightTextEdit.EditValue = Items12(33)
             If Items12(34).Length > 0 Then WeightTextEdit.EditValue = Items12(34)
-            If Items12(35).Length > 0 Then VolumeTextEdit.EditValue = Items12(35)
+            If Items12(35).Length > 0 Then TextEdit37.EditValue = Items12(35)
             If Items12(36).Length > 0 Then CommentMemoEdit.EditValue = String.Empty
-            If Items12(37).Length > 0 Then ObservationTextEdit.EditValue = Items12(37)
+            If Items12(37).Length > 0 Then TextEdit38.EditValue = Items12(37)
             If Items12(38).Length > 0 Then DueDateEdit.Text = Items12(38)
             If Items12(39).Length > 0 Then BillingLookUp.EditValue = Convert.ToInt32(Items12(39))
-            If Items12(40).Length > 0 Then ThirdLookUp.EditValue = Convert.ToInt32(Items12(40))
+            If Items12(40).Length > 0 Then LookUp16.EditValue = Convert.ToInt32(Items12(40))
             ' Index 41 writes the same lookup as index 5 and is applied later, so it wins when
             ' both are non-empty.
             If Items12(41).Length > 0 Then LookupEditor01.EditValue = Convert.ToInt32(Items12(41))

@@ -35,8 +35,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 GridHelper.BindLookUpFromFile(BillingLookUp(), BillingLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             End If
             If FormLauncher.CountryCode.Length > 0 Then
-                CountryLookUp().Tag = CallerVerifier.GetString2(-1143589584) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144894471), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
-                GridHelper.BindLookUpFromFile(CountryLookUp(), CountryLookUp().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
+                LookUp09().Tag = CallerVerifier.GetString2(-1143589584) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144894471), String.Empty, False) & CallerVerifier.GetString2(-1144242503)
+                GridHelper.BindLookUpFromFile(LookUp09(), LookUp09().Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258481), String.Empty, False, 12)
             End If
             If FormLauncher.CurrencyCode.Length > 0 Then
                 GetProfileLookUp().Tag = CallerVerifier.GetString2(-1142764512) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144894644), String.Empty, False) & CallerVerifier.GetString2(-1144242503)

@@ -50,14 +50,14 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' A SearchLookUpEdit shows and searches its dropdown rows in the GridView set as its popup
     ''' view, so dropdown columns are configured on that view.
     ''' </summary>
-    Friend WithEvents GridView01 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     ''' <summary>
     ''' When the date is cleared, EditValue can be Nothing. Read it through a null check before
     ''' converting it to a DateTime.
     ''' </summary>
-    Friend WithEvents DateEdit01 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetStartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView02 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ContextMenu1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuItem013 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem023 As System.Windows.Forms.ToolStripMenuItem
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuSeparator022 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem063 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton102 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents LookUp03 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents MainLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton02 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label21 As DevExpress.XtraEditors.LabelControl
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents ToolbarButton21 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton22 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton23 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents LookUp04 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLanguageLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TextEdit23 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButton05 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ToolbarButton24 As DevExpress.XtraBars.BarButtonItem
@@ -123,10 +123,10 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents ToolbarButton27 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton28 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents CheckItem012 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents CheckEdit01 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents CheckEdit02 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetLoggingCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetTrackingCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Label28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUp05 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetThemeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TabControl012 As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents TabPage012 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPage022 As DevExpress.XtraTab.XtraTabPage
@@ -148,9 +148,9 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuItem21 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label33 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUp06 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DetailLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LookUp07 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ToolbarButton29 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents MenuItem24 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton30 As DevExpress.XtraBars.BarButtonItem
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuItem54 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label45 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUp02 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView03 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents CardGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton14 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MenuItem55 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton56 As DevExpress.XtraBars.BarButtonItem
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents TextEdit58 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label47 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUp03 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView04 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LinesView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton17 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MenuItem63 As System.Windows.Forms.ToolStripMenuItem
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents TabPage05 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents Label48 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUp04 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents GridView05 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ItemsGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents TextEdit59 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label49 As DevExpress.XtraEditors.LabelControl

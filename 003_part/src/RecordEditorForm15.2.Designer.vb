@@ -19,16 +19,16 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.ActiveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.ToolbarManager = New DevExpress.XtraBars.BarManager(Me._components)
         Me.MainBar = New DevExpress.XtraBars.Bar()
-        Me.CloseItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.ApplyItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.CancelItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.HelpItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetCloseItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetApplyItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetCancelItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetHelpItem = New DevExpress.XtraBars.BarButtonItem()
         Me.AboutItem = New DevExpress.XtraBars.BarButtonItem()
         Me.SecondaryBar = New DevExpress.XtraBars.Bar()
         Me.SaveButtonItem = New DevExpress.XtraBars.BarButtonItem()
         Me.ExportItem = New DevExpress.XtraBars.BarButtonItem()
         Me.PrintButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.ResetItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetResetItem = New DevExpress.XtraBars.BarButtonItem()
         Me.ToolsMenuItem = New DevExpress.XtraBars.BarSubItem()
         Me.ImportItem = New DevExpress.XtraBars.BarButtonItem()
         Me.RecentMenuItem = New DevExpress.XtraBars.BarSubItem()
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.NotesMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.StatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.StatusCaptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.TypeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTypeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TypeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LocationLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.LocationLabel = New DevExpress.XtraEditors.LabelControl()
@@ -83,13 +83,13 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.GeneralTab = New DevExpress.XtraTab.XtraTabPage()
         Me.EndLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LimitTimeEdit = New DevExpress.XtraEditors.TimeEdit()
-        Me.LimitDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetEndDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.HistoryTab = New DevExpress.XtraTab.XtraTabPage()
-        Me.ShowDetailsCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.EnableCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetShowDetailsCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetEnableCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.FooterGroup = New DevExpress.XtraEditors.GroupControl()
         Me.DeadlineTimeEdit = New DevExpress.XtraEditors.TimeEdit()
-        Me.DeadlineDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.GetDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.StartLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SaveButton = New DevExpress.XtraEditors.SimpleButton()
         Me.RegionSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         CType(Me.CodeTextEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TypeLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTypeLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LocationLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ItemSearchLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ItemGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -135,16 +135,16 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.DetailTabs.SuspendLayout()
         Me.GeneralTab.SuspendLayout()
         CType(Me.LimitTimeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LimitDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.LimitDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEndDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEndDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.HistoryTab.SuspendLayout()
-        CType(Me.ShowDetailsCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EnableCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetShowDetailsCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetEnableCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FooterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FooterGroup.SuspendLayout()
         CType(Me.DeadlineTimeEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DeadlineDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DeadlineDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegionSearchLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegionGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.OwnerLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.MainGroup.Controls.Add(Me.NotesMemo)
         Me.MainGroup.Controls.Add(Me.StatusLookUp)
         Me.MainGroup.Controls.Add(Me.StatusCaptionLabel)
-        Me.MainGroup.Controls.Add(Me.TypeLookUp)
+        Me.MainGroup.Controls.Add(Me.GetTypeLookUp)
         Me.MainGroup.Controls.Add(Me.TypeLabel)
         Me.MainGroup.Controls.Add(Me.LocationLookUp)
         Me.MainGroup.Controls.Add(Me.LocationLabel)
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.ToolbarManager.DockControls.Add(Me.LeftDock)
         Me.ToolbarManager.DockControls.Add(Me.RightDock)
         Me.ToolbarManager.Form = Me
-        Me.ToolbarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButtonItem, Me.PrintButtonItem, Me.ExportItem, Me.ToolsMenuItem, Me.ImportItem, Me.RecentMenuItem, Me.ResetItem, Me.ApplyItem, Me.CancelItem, Me.HelpItem, Me.AboutItem, Me.CloseItem})
+        Me.ToolbarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButtonItem, Me.PrintButtonItem, Me.ExportItem, Me.ToolsMenuItem, Me.ImportItem, Me.RecentMenuItem, Me.GetResetItem, Me.GetApplyItem, Me.GetCancelItem, Me.GetHelpItem, Me.AboutItem, Me.GetCloseItem})
         Me.ToolbarManager.MainMenu = Me.MainBar
         Me.ToolbarManager.MaxItemId = 15
         Me.ToolbarManager.StatusBar = Me.SecondaryBar
@@ -207,44 +207,44 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.MainBar.DockCol = 0
         Me.MainBar.DockRow = 0
         Me.MainBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.MainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.CloseItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ApplyItem), New DevExpress.XtraBars.LinkPersistInfo(Me.CancelItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.HelpItem), New DevExpress.XtraBars.LinkPersistInfo(Me.AboutItem, True)})
+        Me.MainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.GetCloseItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetApplyItem), New DevExpress.XtraBars.LinkPersistInfo(Me.GetCancelItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.GetHelpItem), New DevExpress.XtraBars.LinkPersistInfo(Me.AboutItem, True)})
         Me.MainBar.OptionsBar.MultiLine = True
         Me.MainBar.OptionsBar.UseWholeRow = True
         Me.MainBar.Text = "Main menu"
         '
         'CloseItem
         '
-        Me.CloseItem.Caption = "Salir"
-        Me.CloseItem.Id = 14
-        Me.CloseItem.ImageOptions.Image = ImageResources.GetBitmap0992()
-        Me.CloseItem.Name = "Mnuopsalir"
-        Me.CloseItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.GetCloseItem.Caption = "Salir"
+        Me.GetCloseItem.Id = 14
+        Me.GetCloseItem.ImageOptions.Image = ImageResources.GetBitmap0992()
+        Me.GetCloseItem.Name = "Mnuopsalir"
+        Me.GetCloseItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
         'ApplyItem
         '
-        Me.ApplyItem.Caption = "Cancelar"
-        Me.ApplyItem.Id = 10
-        Me.ApplyItem.ImageOptions.Image = ImageResources.GetBitmap303()
-        Me.ApplyItem.Name = "BarButtonItem4"
-        Me.ApplyItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.GetApplyItem.Caption = "Cancelar"
+        Me.GetApplyItem.Id = 10
+        Me.GetApplyItem.ImageOptions.Image = ImageResources.GetBitmap303()
+        Me.GetApplyItem.Name = "BarButtonItem4"
+        Me.GetApplyItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
         'CancelItem
         '
-        Me.CancelItem.Caption = "Imprimir"
-        Me.CancelItem.Id = 11
-        Me.CancelItem.ImageOptions.Image = ImageResources.LoadBitmap092()
-        Me.CancelItem.Name = "btnimprimir"
-        Me.CancelItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
-        Me.CancelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.GetCancelItem.Caption = "Imprimir"
+        Me.GetCancelItem.Id = 11
+        Me.GetCancelItem.ImageOptions.Image = ImageResources.LoadBitmap092()
+        Me.GetCancelItem.Name = "btnimprimir"
+        Me.GetCancelItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.GetCancelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '
         'HelpItem
         '
-        Me.HelpItem.Caption = "Guardar"
-        Me.HelpItem.Id = 12
-        Me.HelpItem.ImageOptions.Image = ImageResources.LoadBitmap091()
-        Me.HelpItem.Name = "btneditar"
-        Me.HelpItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
-        Me.HelpItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.GetHelpItem.Caption = "Guardar"
+        Me.GetHelpItem.Id = 12
+        Me.GetHelpItem.ImageOptions.Image = ImageResources.LoadBitmap091()
+        Me.GetHelpItem.Name = "btneditar"
+        Me.GetHelpItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.GetHelpItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '
         'AboutItem
         '
@@ -261,7 +261,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.SecondaryBar.DockCol = 0
         Me.SecondaryBar.DockRow = 0
         Me.SecondaryBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.SecondaryBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SaveButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ExportItem), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintButtonItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ResetItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolsMenuItem)})
+        Me.SecondaryBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SaveButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ExportItem), New DevExpress.XtraBars.LinkPersistInfo(Me.PrintButtonItem, True), New DevExpress.XtraBars.LinkPersistInfo(Me.GetResetItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ToolsMenuItem)})
         Me.SecondaryBar.OptionsBar.AllowQuickCustomization = False
         Me.SecondaryBar.OptionsBar.DrawDragBorder = False
         Me.SecondaryBar.OptionsBar.UseWholeRow = True
@@ -293,11 +293,11 @@ Partial Public NotInheritable Class RecordEditorForm15
         '
         'ResetItem
         '
-        Me.ResetItem.Caption = "Usuarios"
-        Me.ResetItem.Id = 9
-        Me.ResetItem.ImageOptions.Image = ImageResources.BitmapResource087()
-        Me.ResetItem.Name = "Mnuadministracion"
-        Me.ResetItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.GetResetItem.Caption = "Usuarios"
+        Me.GetResetItem.Id = 9
+        Me.GetResetItem.ImageOptions.Image = ImageResources.BitmapResource087()
+        Me.GetResetItem.Name = "Mnuadministracion"
+        Me.GetResetItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
         'ToolsMenuItem
         '
@@ -508,15 +508,15 @@ Partial Public NotInheritable Class RecordEditorForm15
         '
         'TypeLookUp
         '
-        Me.TypeLookUp.Location = New System.Drawing.Point(322, 50)
-        Me.TypeLookUp.MenuManager = Me.ToolbarManager
-        Me.TypeLookUp.Name = "cbotipousuario"
-        Me.TypeLookUp.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.TypeLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.TypeLookUp.Properties.MaxLength = 12
-        Me.TypeLookUp.Properties.NullText = ""
-        Me.TypeLookUp.Size = New System.Drawing.Size(143, 20)
-        Me.TypeLookUp.TabIndex = 104
+        Me.GetTypeLookUp.Location = New System.Drawing.Point(322, 50)
+        Me.GetTypeLookUp.MenuManager = Me.ToolbarManager
+        Me.GetTypeLookUp.Name = "cbotipousuario"
+        Me.GetTypeLookUp.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTypeLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetTypeLookUp.Properties.MaxLength = 12
+        Me.GetTypeLookUp.Properties.NullText = ""
+        Me.GetTypeLookUp.Size = New System.Drawing.Size(143, 20)
+        Me.GetTypeLookUp.TabIndex = 104
         '
         'TypeLabel
         '
@@ -828,7 +828,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         '
         Me.GeneralTab.Controls.Add(Me.EndLabel)
         Me.GeneralTab.Controls.Add(Me.LimitTimeEdit)
-        Me.GeneralTab.Controls.Add(Me.LimitDateEdit)
+        Me.GeneralTab.Controls.Add(Me.GetEndDateEdit)
         Me.GeneralTab.Controls.Add(Me.MainGroup)
         Me.GeneralTab.Controls.Add(Me.DetailsGroup)
         Me.GeneralTab.ImageOptions.Image = CType(resources.GetObject("XtraTabPage7.ImageOptions.Image"), System.Drawing.Image)
@@ -859,26 +859,26 @@ Partial Public NotInheritable Class RecordEditorForm15
         '
         'LimitDateEdit
         '
-        Me.LimitDateEdit.EditValue = Nothing
-        Me.LimitDateEdit.Location = New System.Drawing.Point(561, 3)
-        Me.LimitDateEdit.MenuManager = Me.ToolbarManager
-        Me.LimitDateEdit.Name = "dtdfecha"
-        Me.LimitDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.LimitDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.LimitDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.LimitDateEdit.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
-        Me.LimitDateEdit.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.LimitDateEdit.Properties.EditFormat.FormatString = "dd/MM/yyyy"
-        Me.LimitDateEdit.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.LimitDateEdit.Properties.Mask.EditMask = "dd/MM/yyyy"
-        Me.LimitDateEdit.Properties.ShowWeekNumbers = True
-        Me.LimitDateEdit.Size = New System.Drawing.Size(85, 20)
-        Me.LimitDateEdit.TabIndex = 327
+        Me.GetEndDateEdit.EditValue = Nothing
+        Me.GetEndDateEdit.Location = New System.Drawing.Point(561, 3)
+        Me.GetEndDateEdit.MenuManager = Me.ToolbarManager
+        Me.GetEndDateEdit.Name = "dtdfecha"
+        Me.GetEndDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetEndDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetEndDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetEndDateEdit.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
+        Me.GetEndDateEdit.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetEndDateEdit.Properties.EditFormat.FormatString = "dd/MM/yyyy"
+        Me.GetEndDateEdit.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetEndDateEdit.Properties.Mask.EditMask = "dd/MM/yyyy"
+        Me.GetEndDateEdit.Properties.ShowWeekNumbers = True
+        Me.GetEndDateEdit.Size = New System.Drawing.Size(85, 20)
+        Me.GetEndDateEdit.TabIndex = 327
         '
         'HistoryTab
         '
-        Me.HistoryTab.Controls.Add(Me.ShowDetailsCheck)
-        Me.HistoryTab.Controls.Add(Me.EnableCheck)
+        Me.HistoryTab.Controls.Add(Me.GetShowDetailsCheck)
+        Me.HistoryTab.Controls.Add(Me.GetEnableCheck)
         Me.HistoryTab.Controls.Add(Me.FooterGroup)
         Me.HistoryTab.Controls.Add(Me.OkButton)
         Me.HistoryTab.ImageOptions.Image = ImageResources.BitmapResource087()
@@ -888,40 +888,40 @@ Partial Public NotInheritable Class RecordEditorForm15
         '
         'ShowDetailsCheck
         '
-        Me.ShowDetailsCheck.EditValue = True
-        Me.ShowDetailsCheck.Location = New System.Drawing.Point(219, 166)
-        Me.ShowDetailsCheck.MenuManager = Me.ToolbarManager
-        Me.ShowDetailsCheck.Name = "chkmensajeemergente"
-        Me.ShowDetailsCheck.Properties.Caption = "Cola Whatsapp"
-        Me.ShowDetailsCheck.Size = New System.Drawing.Size(79, 20)
+        Me.GetShowDetailsCheck.EditValue = True
+        Me.GetShowDetailsCheck.Location = New System.Drawing.Point(219, 166)
+        Me.GetShowDetailsCheck.MenuManager = Me.ToolbarManager
+        Me.GetShowDetailsCheck.Name = "chkmensajeemergente"
+        Me.GetShowDetailsCheck.Properties.Caption = "Cola Whatsapp"
+        Me.GetShowDetailsCheck.Size = New System.Drawing.Size(79, 20)
         ToolTipTitleItem41.Text = "si marcas esta opción la nota"
         ToolTipItem83.LeftIndent = 6
         ToolTipItem83.Text = "Si marcas este casillero, una notificación se envia a la" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "pantalla, " & "final_warning.png"
         SuperToolTip26.Items.Add(ToolTipTitleItem41)
         SuperToolTip26.Items.Add(ToolTipItem83)
-        Me.ShowDetailsCheck.SuperTip = SuperToolTip26
-        Me.ShowDetailsCheck.TabIndex = 333
+        Me.GetShowDetailsCheck.SuperTip = SuperToolTip26
+        Me.GetShowDetailsCheck.TabIndex = 333
         '
         'EnableCheck
         '
-        Me.EnableCheck.EditValue = True
-        Me.EnableCheck.Location = New System.Drawing.Point(11, 166)
-        Me.EnableCheck.MenuManager = Me.ToolbarManager
-        Me.EnableCheck.Name = "CheckEdit1"
-        Me.EnableCheck.Properties.Caption = "No Visible"
-        Me.EnableCheck.Size = New System.Drawing.Size(189, 20)
+        Me.GetEnableCheck.EditValue = True
+        Me.GetEnableCheck.Location = New System.Drawing.Point(11, 166)
+        Me.GetEnableCheck.MenuManager = Me.ToolbarManager
+        Me.GetEnableCheck.Name = "CheckEdit1"
+        Me.GetEnableCheck.Properties.Caption = "No Visible"
+        Me.GetEnableCheck.Size = New System.Drawing.Size(189, 20)
         ToolTipTitleItem42.Text = "si marcas esta opción la nota"
         ToolTipItem84.LeftIndent = 6
         ToolTipItem84.Text = "No visible  te " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "ayudará a llevar tu "
         SuperToolTip27.Items.Add(ToolTipTitleItem42)
         SuperToolTip27.Items.Add(ToolTipItem84)
-        Me.EnableCheck.SuperTip = SuperToolTip27
-        Me.EnableCheck.TabIndex = 332
+        Me.GetEnableCheck.SuperTip = SuperToolTip27
+        Me.GetEnableCheck.TabIndex = 332
         '
         'FooterGroup
         '
         Me.FooterGroup.Controls.Add(Me.DeadlineTimeEdit)
-        Me.FooterGroup.Controls.Add(Me.DeadlineDateEdit)
+        Me.FooterGroup.Controls.Add(Me.GetDateEdit)
         Me.FooterGroup.Controls.Add(Me.StartLabel)
         Me.FooterGroup.Controls.Add(Me.SaveButton)
         Me.FooterGroup.Controls.Add(Me.RegionSearchLookUp)
@@ -953,21 +953,21 @@ Partial Public NotInheritable Class RecordEditorForm15
         '
         'DeadlineDateEdit
         '
-        Me.DeadlineDateEdit.EditValue = Nothing
-        Me.DeadlineDateEdit.Location = New System.Drawing.Point(127, 25)
-        Me.DeadlineDateEdit.MenuManager = Me.ToolbarManager
-        Me.DeadlineDateEdit.Name = "txtfechafinal"
-        Me.DeadlineDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.DeadlineDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.DeadlineDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.DeadlineDateEdit.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
-        Me.DeadlineDateEdit.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.DeadlineDateEdit.Properties.EditFormat.FormatString = "dd/MM/yyyy"
-        Me.DeadlineDateEdit.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.DeadlineDateEdit.Properties.Mask.EditMask = "dd/MM/yyyy"
-        Me.DeadlineDateEdit.Properties.ShowWeekNumbers = True
-        Me.DeadlineDateEdit.Size = New System.Drawing.Size(85, 20)
-        Me.DeadlineDateEdit.TabIndex = 335
+        Me.GetDateEdit.EditValue = Nothing
+        Me.GetDateEdit.Location = New System.Drawing.Point(127, 25)
+        Me.GetDateEdit.MenuManager = Me.ToolbarManager
+        Me.GetDateEdit.Name = "txtfechafinal"
+        Me.GetDateEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetDateEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetDateEdit.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.GetDateEdit.Properties.DisplayFormat.FormatString = "dd/MM/yyyy"
+        Me.GetDateEdit.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetDateEdit.Properties.EditFormat.FormatString = "dd/MM/yyyy"
+        Me.GetDateEdit.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GetDateEdit.Properties.Mask.EditMask = "dd/MM/yyyy"
+        Me.GetDateEdit.Properties.ShowWeekNumbers = True
+        Me.GetDateEdit.Size = New System.Drawing.Size(85, 20)
+        Me.GetDateEdit.TabIndex = 335
         '
         'StartLabel
         '
@@ -1133,7 +1133,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         CType(Me.CodeTextEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NotesMemo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TypeLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTypeLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LocationLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ItemSearchLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ItemGridView, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1153,17 +1153,17 @@ Partial Public NotInheritable Class RecordEditorForm15
         Me.GeneralTab.ResumeLayout(False)
         Me.GeneralTab.PerformLayout()
         CType(Me.LimitTimeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LimitDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LimitDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEndDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEndDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.HistoryTab.ResumeLayout(False)
-        CType(Me.ShowDetailsCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EnableCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetShowDetailsCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetEnableCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FooterGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.FooterGroup.ResumeLayout(False)
         Me.FooterGroup.PerformLayout()
         CType(Me.DeadlineTimeEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DeadlineDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DeadlineDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetDateEdit.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegionSearchLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegionGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.OwnerLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -83,7 +83,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         CustomerSearchLookUp().Tag = (CallerVerifier.GetString2(-1144214556) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144214641)) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213770), CallerVerifier.GetString2(-1144213794), False) & CallerVerifier.GetString2(-1144213839)
         GridHelper.BindSearchLookUpFromDatabase(CustomerSearchLookUp(), CustomerSearchLookUp().Properties.View, CStr(CustomerSearchLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144213896), True, True)
         CustomerSearchLookUp().Properties.View.OptionsView.ShowAutoFilterRow = True
-      Else : CustomerSearchLookUp().Visible = False : CustomerLabel().Visible = False : ClearButton().Visible = False : End If
+      Else : CustomerSearchLookUp().Visible = False : StatusLabel().Visible = False : ClearButton().Visible = False : End If
       If ShowThirdPanel Then
         CategoryLookUp().Tag = (CallerVerifier.GetString2(-1144213995) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False)) & CallerVerifier.GetString2(-1144213609)
         GridHelper.BindLookUpFromFile(CategoryLookUp(), CStr(CategoryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144213696), String.Empty, False, 12)
@@ -146,10 +146,10 @@ Partial Public NotInheritable Class RecordEditorForm15
           End If
           If Not sqlReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
             GetEndDateEdit().DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
-            GetEndTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
+            EndTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
           Else
             GetEndDateEdit().DateTime = Now
-            GetEndTimeEdit().Time = Now
+            EndTimeEdit().Time = Now
           End If
         Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
         sqlReader.Close() : sqlReader = Nothing
@@ -190,10 +190,10 @@ Partial Public NotInheritable Class RecordEditorForm15
           End If
           If Not oleReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
             GetEndDateEdit().DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
-            GetEndTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
+            EndTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
           Else
             GetEndDateEdit().DateTime = Now
-            GetEndTimeEdit().Time = Now
+            EndTimeEdit().Time = Now
           End If
         Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
         oleReader.Close() : oleReader = Nothing

@@ -40,7 +40,7 @@ Partial Class RecordEditorForm15
     Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents StatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents StatusCaptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TypeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetTypeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TypeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LocationLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LocationLabel As DevExpress.XtraEditors.LabelControl

@@ -17,7 +17,7 @@ Partial Public NotInheritable Class RecordEditorForm15
 
 
             dttLavorazione.DateTime = CDate(AppHelper.GetTodayShortDate())
-            GetStartTimeEdit.EditValue = AppHelper.GetTimeOfDayText()
+            StartTimeEdit.EditValue = AppHelper.GetTimeOfDayText()
 
 
             OwnerLookUp.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             Dim sql As New List(Of String)
             Dim sqlC As String
             sqlC = CallerVerifier.GetString2(-1143769302)
-            sqlC &= CallerVerifier.GetString2(-1143769335) & DataAccess.LogFolderName & AppHelper.SwapDayMonthFormat(GetEndDateEdit.Text) & CallerVerifier.GetString2(-1144118488) & GetEndTimeEdit.Text & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
+            sqlC &= CallerVerifier.GetString2(-1143769335) & DataAccess.LogFolderName & AppHelper.SwapDayMonthFormat(GetEndDateEdit.Text) & CallerVerifier.GetString2(-1144118488) & EndTimeEdit.Text & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
             sqlC &= CallerVerifier.GetString2(-1143769313) & DataAccess.LogFolderName & AppHelper.SwapDayMonthFormat(EndDateEdit.Text) & CallerVerifier.GetString2(-1144118488) & EndTimeEdit.Text & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
             sqlC &= CallerVerifier.GetString2(-1143768852) & DataAccess.LogFolderName & AppHelper.SwapDayMonthFormat(StartDateEdit.Text) & CallerVerifier.GetString2(-1144118488) & StartTimeEdit.Text & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144066343)
             sqlC += CallerVerifier.GetString2(-1143768845) & IIf(ActiveCheck.Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & CallerVerifier.GetString2(-1144066343)

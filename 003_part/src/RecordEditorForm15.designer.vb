@@ -15,21 +15,21 @@ Partial Public NotInheritable Class RecordEditorForm15
     Private _components As System.ComponentModel.IContainer
 
     Friend WithEvents StartLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CloseItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetCloseItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents CancelItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetCancelItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents LimitTimeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents LimitDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetEndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents DeadlineTimeEdit As DevExpress.XtraEditors.TimeEdit
-    Friend WithEvents DeadlineDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents ShowDetailsCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents HelpItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GetShowDetailsCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetEnableCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetHelpItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolsMenuItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents ExportItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RecentMenuItem As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ResetItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ApplyItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetResetItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GetApplyItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ImportItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents AboutItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents EndLabel As DevExpress.XtraEditors.LabelControl

@@ -9,7 +9,7 @@ Partial NotInheritable Class RecordEditorForm25
     Friend WithEvents ExportButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SideBar As DevExpress.XtraBars.Bar
     Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents CancelItemButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RowCountItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ActiveCheckEditor As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
@@ -46,7 +46,7 @@ Partial NotInheritable Class RecordEditorForm25
     Friend WithEvents NotesLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ProductLookup As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents ProductView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _detailSchema As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DateEditor As DevExpress.XtraEditors.DateEdit
     Friend WithEvents GridHost As DevExpress.XtraGrid.GridControl
     Friend WithEvents ItemsView As DevExpress.XtraGrid.Views.Grid.GridView

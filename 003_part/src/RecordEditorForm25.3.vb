@@ -32,10 +32,10 @@ Partial Public NotInheritable Class RecordEditorForm25
         Try
             If _detailView Is Nothing Then
                 RowCountItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246595)
-                FocusedRowItem.Caption = CallerVerifier.GetString2(-1144099316)
+                SaveItem.Caption = CallerVerifier.GetString2(-1144099316)
             Else
                 RowCountItem.Caption = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144246646), _detailView.RowCount)
-                FocusedRowItem.Caption = (_detailView.FocusedRowHandle + 1).ToString()
+                SaveItem.Caption = (_detailView.FocusedRowHandle + 1).ToString()
             End If
         Catch ex As Exception
 
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class RecordEditorForm25
         SaveButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
         PrintButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
         ExportButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
-        FocusedRowItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        SaveItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
         RowCountItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
     End Sub
 

@@ -65,7 +65,7 @@ Partial Class RecordEditorForm25
         Me.GetStatusLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TitleEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ProductLookup = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.ProductView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._detailSchema = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.NotesEditor = New DevExpress.XtraEditors.TextEdit()
         Me.NotesLabel = New DevExpress.XtraEditors.LabelControl()
         Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
@@ -118,7 +118,7 @@ Partial Class RecordEditorForm25
         Me.FilterGroup.SuspendLayout()
         CType(Me.TitleEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ProductLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ProductView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me._detailSchema, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NotesEditor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TotalEditor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DiscountEditor.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -613,17 +613,17 @@ Partial Class RecordEditorForm25
         Me.ProductLookup.Name = "GridLookUpEditOrd"
         Me.ProductLookup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.ProductLookup.Properties.NullText = String.Empty
-        Me.ProductLookup.Properties.PopupView = Me.ProductView
+        Me.ProductLookup.Properties.PopupView = Me._detailSchema
         Me.ProductLookup.Size = New System.Drawing.Size(248, 20)
         Me.ProductLookup.TabIndex = 1
         '
         'ProductView
         '
-        Me.ProductView.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
-        Me.ProductView.Name = "grdViewOrder"
-        Me.ProductView.OptionsFind.AlwaysVisible = True
-        Me.ProductView.OptionsSelection.EnableAppearanceFocusedCell = False
-        Me.ProductView.OptionsView.ShowGroupPanel = False
+        Me._detailSchema.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
+        Me._detailSchema.Name = "grdViewOrder"
+        Me._detailSchema.OptionsFind.AlwaysVisible = True
+        Me._detailSchema.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me._detailSchema.OptionsView.ShowGroupPanel = False
         '
         'NotesEditor
         '
@@ -1064,7 +1064,7 @@ Partial Class RecordEditorForm25
         Me.FilterGroup.PerformLayout()
         CType(Me.TitleEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProductLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ProductView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me._detailSchema, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NotesEditor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TotalEditor.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DiscountEditor.Properties, System.ComponentModel.ISupportInitialize).EndInit()

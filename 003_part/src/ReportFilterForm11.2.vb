@@ -29,19 +29,19 @@ Partial Public Class ReportFilterForm11
 
     Private Sub OnFromDatePreviousClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Date drops the time part, so stepping always lands on midnight.
-        EditDate.DateTime = EditDate.DateTime.Date.AddDays(-1).Date
+        dateEditFirst.DateTime = dateEditFirst.DateTime.Date.AddDays(-1).Date
     End Sub
 
     Private Sub OnFromDateNextClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        EditDate.DateTime = EditDate.DateTime.Date.AddDays(1).Date
+        dateEditFirst.DateTime = dateEditFirst.DateTime.Date.AddDays(1).Date
     End Sub
 
     Private Sub OnToDatePreviousClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        EditDateTo.DateTime = EditDateTo.DateTime.Date.AddDays(-1).Date
+        dateEditLast.DateTime = dateEditLast.DateTime.Date.AddDays(-1).Date
     End Sub
 
     Private Sub OnToDateNextClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        EditDateTo.DateTime = EditDateTo.DateTime.Date.AddDays(1).Date
+        dateEditLast.DateTime = dateEditLast.DateTime.Date.AddDays(1).Date
     End Sub
 
     Public Sub ValidateFromDate()
@@ -63,11 +63,11 @@ Partial Public Class ReportFilterForm11
             ' unchanged, the editor gets AliceBlue to mark "no data", and the sentinel itself is
             ' still shown.
             If firstDate = CDate("2100-01-01") Then
-                EditDate.BackColor = Color.AliceBlue
+                dateEditFirst.BackColor = Color.AliceBlue
             Else
-                EditDate.BackColor = Color.Azure
+                dateEditFirst.BackColor = Color.Azure
             End If
-            EditDate.EditValue = firstDate
+            dateEditFirst.EditValue = firstDate
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error while reading the start date: " & ex.Message.ToString, 10000)
         End Try
@@ -89,11 +89,11 @@ Partial Public Class ReportFilterForm11
             ' 1900-01-01 is the matching sentinel for the end date: with no non-null DateTo in
             ' either table, the editor turns AliceBlue and shows it.
             If lastDate = CDate("1900-01-01") Then
-                EditDateTo.BackColor = Color.AliceBlue
+                dateEditLast.BackColor = Color.AliceBlue
             Else
-                EditDateTo.BackColor = Color.Azure
+                dateEditLast.BackColor = Color.Azure
             End If
-            EditDateTo.EditValue = lastDate
+            dateEditLast.EditValue = lastDate
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error while reading the end date: " & ex.Message.ToString, 10000)
         End Try

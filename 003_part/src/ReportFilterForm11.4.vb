@@ -234,7 +234,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                 End If
             Next
 
-            If totalRowCheck.Checked Then
+            If checkBoxOpenPage.Checked Then
                 newRow = reportTable.NewRow
                 _rowIndex += 1
                 newRow.Item(CallerVerifier.GetString2(-1144101327)) = _rowIndex

@@ -29,11 +29,11 @@ Partial Public Class ReportFilterForm11
 #End Region
 #Region "Ve Bieu Do"
     Private Sub BuildDetailReport(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Me.Gv_Main.DataSource Is Nothing Then
+        If Me.GridView1.DataSource Is Nothing Then
             GridHelper.ShowTimedAlert("Không có dữ liệu để vẽ biểu đồ.", 10000)
             Exit Sub
         End If
-        If Me.Gv_Main.DataRowCount <> 4 Then
+        If Me.GridView1.DataRowCount <> 4 Then
             GridHelper.ShowTimedAlert("Không có dữ liệu để vẽ biểu đồ.", 10000)
             Exit Sub
         End If
@@ -63,7 +63,7 @@ Partial Public Class ReportFilterForm11
             Next
             _rowIndex = 0
             For _columnIndex = 0 To 3
-                Dim m1 As DataRowView = TryCast(Gv_Main.GetRow(_columnIndex), DataRowView)
+                Dim m1 As DataRowView = TryCast(GridView1.GetRow(_columnIndex), DataRowView)
                 If m1 Is Nothing Then
                     Continue For
                 End If
@@ -210,10 +210,10 @@ Partial Public Class ReportFilterForm11
 
     Private Sub OpenReportUrl(ByVal allCells As Boolean)
         Try
-            _focusedDisplayText = Gv_Main.GetFocusedDisplayText()
-            Dim rows As DataRow = Gv_Main.GetDataRow(Gv_Main.FocusedRowHandle)
+            _focusedDisplayText = GridView1.GetFocusedDisplayText()
+            Dim rows As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             _focusedItemId = CInt(rows("KPIId"))
-            _focusedColumnKey = Gv_Main.FocusedColumn.Name.Replace("Col", String.Empty)
+            _focusedColumnKey = GridView1.FocusedColumn.Name.Replace("Col", String.Empty)
             _focusedPeriod = 0
             If _focusedColumnKey.StartsWith("a") Then
                 _focusedPeriod = ParsePeriodNumber(_focusedColumnKey)

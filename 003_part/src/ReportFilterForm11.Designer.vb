@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.StatusBar = New DevExpress.XtraBars.Bar()
         Me.ToolbarAramaBox = New DevExpress.XtraBars.BarEditItem()
         Me.AramaBoxEditor = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
-        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.progressBarItem = New DevExpress.XtraBars.BarButtonItem()
         Me.kytcek = New DevExpress.XtraBars.BarButtonItem()
         Me.DurumGostergesi = New DevExpress.XtraBars.BarEditItem()
         Me.RepositoryItemProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemProgressBar()
@@ -28,9 +28,9 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.BottomDock = New DevExpress.XtraBars.BarDockControl()
         Me.LeftDock = New DevExpress.XtraBars.BarDockControl()
         Me.RightDock = New DevExpress.XtraBars.BarDockControl()
-        Me.saveButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.printButton = New DevExpress.XtraBars.BarButtonItem()
-        Me.clearButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetSaveButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetPrintButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.GetClearButton = New DevExpress.XtraBars.BarButtonItem()
         Me.reloadButton = New DevExpress.XtraBars.BarButtonItem()
         Me.applyButton = New DevExpress.XtraBars.BarButtonItem()
         Me.cancelButton = New DevExpress.XtraBars.BarButtonItem()
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.MalzemeAramaEditorSecLabel = New DevExpress.XtraBars.BarEditItem()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me._components)
         Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
-        Me.lookupEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetPeriodLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me._components)
@@ -75,33 +75,33 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.PanelControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.moreButton = New DevExpress.XtraEditors.DropDownButton()
         Me.morePopup = New DevExpress.XtraBars.PopupMenu(Me._components)
-        Me.totalLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetFirstCountLabel = New DevExpress.XtraEditors.LabelControl()
         Me.filterCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
-        Me.statusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetSecondCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetLoadButton = New DevExpress.XtraEditors.SimpleButton()
         Me.MAIN_LOKASYON = New DevExpress.XtraEditors.CheckedComboBoxEdit()
-        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton9 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetReport1Button = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetShowButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ANALIZ = New DevExpress.XtraEditors.LookUpEdit()
-        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton()
-        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
-        Me.CheckEdit1 = New DevExpress.XtraEditors.CheckEdit()
-        Me.SimpleButton6 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton5 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton7 = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButton8 = New DevExpress.XtraEditors.SimpleButton()
-        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetCancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetThirdCountLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.GetMergeCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetReport4Button = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetReport5Button = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetRedoButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetFirstButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetLastButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetTotalLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CheckedComboBoxEditMALZEME_CINSI = New DevExpress.XtraEditors.CheckedComboBoxEdit()
-        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetFifthCountLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CheckedComboBoxEditURETICIKODU = New DevExpress.XtraEditors.CheckedComboBoxEdit()
         Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
         Me.CheckedComboBoxEditDETAY = New DevExpress.XtraEditors.CheckedComboBoxEdit()
         Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
         Me.CheckedComboBoxEdit1 = New DevExpress.XtraEditors.CheckedComboBoxEdit()
-        Me.SimpleButton14 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetDeleteButton = New DevExpress.XtraEditors.SimpleButton()
         Me.checkBoxOpenPage = New DevExpress.XtraEditors.CheckEdit()
-        Me.SimpleButton16 = New DevExpress.XtraEditors.SimpleButton()
+        Me.GetSearchButton = New DevExpress.XtraEditors.SimpleButton()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.dateEditFirst = New DevExpress.XtraEditors.DateEdit()
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         CType(Me.SplitContainerControl1.Panel2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainerControl1.Panel2.SuspendLayout()
         Me.SplitContainerControl1.SuspendLayout()
-        CType(Me.lookupEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetPeriodLookUp.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         CType(Me.filterCombo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MAIN_LOKASYON.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ANALIZ.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CheckEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetMergeCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckedComboBoxEditMALZEME_CINSI.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckedComboBoxEditURETICIKODU.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckedComboBoxEditDETAY.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.MainBarManager.DockControls.Add(Me.LeftDock)
         Me.MainBarManager.DockControls.Add(Me.RightDock)
         Me.MainBarManager.Form = Me
-        Me.MainBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ToolbarAramaBox, Me.BarButtonItem1, Me.DurumGostergesi, Me.kytcek, Me.saveButton, Me.printButton, Me.clearButton, Me.reloadButton, Me.applyButton, Me.cancelButton, Me.showButton, Me.hideButton, Me.searchButton, Me.newButton, Me.editButton, Me.deleteButton, Me.undoButton, Me.redoButton, Me.firstButton, Me.lastButton, Me.previewButton})
+        Me.MainBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ToolbarAramaBox, Me.progressBarItem, Me.DurumGostergesi, Me.kytcek, Me.GetSaveButton, Me.GetPrintButton, Me.GetClearButton, Me.reloadButton, Me.applyButton, Me.cancelButton, Me.showButton, Me.hideButton, Me.searchButton, Me.newButton, Me.editButton, Me.deleteButton, Me.undoButton, Me.redoButton, Me.firstButton, Me.lastButton, Me.previewButton})
         Me.MainBarManager.MainMenu = Me.SecondaryBar
         Me.MainBarManager.MaxItemId = 24
         Me.MainBarManager.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.PARABIRIMI, Me.SatirParaBirimiTextEdit, Me.AramaBoxEditor, Me.RepositoryItemProgressBar1})
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.StatusBar.DockCol = 0
         Me.StatusBar.DockRow = 0
         Me.StatusBar.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.StatusBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarAramaBox), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.kytcek, True), New DevExpress.XtraBars.LinkPersistInfo(Me.DurumGostergesi)})
+        Me.StatusBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ToolbarAramaBox), New DevExpress.XtraBars.LinkPersistInfo(Me.progressBarItem), New DevExpress.XtraBars.LinkPersistInfo(Me.kytcek, True), New DevExpress.XtraBars.LinkPersistInfo(Me.DurumGostergesi)})
         Me.StatusBar.OptionsBar.AllowQuickCustomization = False
         Me.StatusBar.OptionsBar.DrawDragBorder = False
         Me.StatusBar.OptionsBar.UseWholeRow = True
@@ -208,11 +208,11 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'BarButtonItem1
         '
-        Me.BarButtonItem1.Caption = "Yenile"
-        Me.BarButtonItem1.Id = 1
-        Me.BarButtonItem1.ImageOptions.Image = ImageResources.BitmapResource038()
-        Me.BarButtonItem1.Name = "BarButtonItem1"
-        Me.BarButtonItem1.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
+        Me.progressBarItem.Caption = "Yenile"
+        Me.progressBarItem.Id = 1
+        Me.progressBarItem.ImageOptions.Image = ImageResources.BitmapResource038()
+        Me.progressBarItem.Name = "BarButtonItem1"
+        Me.progressBarItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
         'kytcek
         '
@@ -274,24 +274,24 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'saveButton
         '
-        Me.saveButton.Caption = "Kaydet"
-        Me.saveButton.Id = 6
-        Me.saveButton.ImageOptions.Image = ImageResources.GetBitmap0172()
-        Me.saveButton.Name = "saveButton"
+        Me.GetSaveButton.Caption = "Kaydet"
+        Me.GetSaveButton.Id = 6
+        Me.GetSaveButton.ImageOptions.Image = ImageResources.GetBitmap0172()
+        Me.GetSaveButton.Name = "saveButton"
         '
         'printButton
         '
-        Me.printButton.Caption = "Kopyala"
-        Me.printButton.Id = 7
-        Me.printButton.ImageOptions.Image = ImageResources.GetCopyBitmap()
-        Me.printButton.Name = "printButton"
+        Me.GetPrintButton.Caption = "Kopyala"
+        Me.GetPrintButton.Id = 7
+        Me.GetPrintButton.ImageOptions.Image = ImageResources.GetCopyBitmap()
+        Me.GetPrintButton.Name = "printButton"
         '
         'clearButton
         '
-        Me.clearButton.Caption = "Yapıştır"
-        Me.clearButton.Id = 8
-        Me.clearButton.ImageOptions.Image = ImageResources.GetBitmap065()
-        Me.clearButton.Name = "clearButton"
+        Me.GetClearButton.Caption = "Yapıştır"
+        Me.GetClearButton.Id = 8
+        Me.GetClearButton.ImageOptions.Image = ImageResources.GetBitmap065()
+        Me.GetClearButton.Name = "clearButton"
         '
         'reloadButton
         '
@@ -444,7 +444,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'SplitContainerControl1.Panel1
         '
-        Me.SplitContainerControl1.Panel1.Controls.Add(Me.lookupEdit)
+        Me.SplitContainerControl1.Panel1.Controls.Add(Me.GetPeriodLookUp)
         Me.SplitContainerControl1.Panel1.Controls.Add(Me.TreeView1)
         Me.SplitContainerControl1.Panel1.Text = "Panel1"
         '
@@ -459,22 +459,22 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'lookupEdit
         '
-        Me.lookupEdit.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GetPeriodLookUp.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.lookupEdit.Location = New System.Drawing.Point(0, 4)
-        Me.lookupEdit.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.lookupEdit.MenuManager = Me.MainBarManager
-        Me.lookupEdit.Name = "lookupEdit"
-        Me.lookupEdit.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.lookupEdit.Properties.NullText = ""
-        Me.lookupEdit.Size = New System.Drawing.Size(283, 22)
+        Me.GetPeriodLookUp.Location = New System.Drawing.Point(0, 4)
+        Me.GetPeriodLookUp.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetPeriodLookUp.MenuManager = Me.MainBarManager
+        Me.GetPeriodLookUp.Name = "lookupEdit"
+        Me.GetPeriodLookUp.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetPeriodLookUp.Properties.NullText = ""
+        Me.GetPeriodLookUp.Size = New System.Drawing.Size(283, 22)
         ToolTipTitleItem6.Text = "Bilgilendirme"
         ToolTipItem6.LeftIndent = 6
         ToolTipItem6.Text = resources.GetString("ToolTipItem6.Text")
         SuperToolTip2.Items.Add(ToolTipTitleItem6)
         SuperToolTip2.Items.Add(ToolTipItem6)
-        Me.lookupEdit.SuperTip = SuperToolTip2
-        Me.lookupEdit.TabIndex = 588
+        Me.GetPeriodLookUp.SuperTip = SuperToolTip2
+        Me.GetPeriodLookUp.TabIndex = 588
         '
         'TreeView1
         '
@@ -643,33 +643,33 @@ Partial Public NotInheritable Class ReportFilterForm11
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PanelControl1.Controls.Add(Me.viewButton)
         Me.PanelControl1.Controls.Add(Me.moreButton)
-        Me.PanelControl1.Controls.Add(Me.totalLabel)
+        Me.PanelControl1.Controls.Add(Me.GetFirstCountLabel)
         Me.PanelControl1.Controls.Add(Me.filterCombo)
-        Me.PanelControl1.Controls.Add(Me.statusLabel)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton3)
+        Me.PanelControl1.Controls.Add(Me.GetSecondCountLabel)
+        Me.PanelControl1.Controls.Add(Me.GetLoadButton)
         Me.PanelControl1.Controls.Add(Me.MAIN_LOKASYON)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton2)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton9)
+        Me.PanelControl1.Controls.Add(Me.GetReport1Button)
+        Me.PanelControl1.Controls.Add(Me.GetShowButton)
         Me.PanelControl1.Controls.Add(Me.ANALIZ)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton1)
-        Me.PanelControl1.Controls.Add(Me.LabelControl7)
-        Me.PanelControl1.Controls.Add(Me.CheckEdit1)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton6)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton5)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton4)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton7)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton8)
-        Me.PanelControl1.Controls.Add(Me.LabelControl6)
+        Me.PanelControl1.Controls.Add(Me.GetCancelButton)
+        Me.PanelControl1.Controls.Add(Me.GetThirdCountLabel)
+        Me.PanelControl1.Controls.Add(Me.GetMergeCheck)
+        Me.PanelControl1.Controls.Add(Me.GetReport4Button)
+        Me.PanelControl1.Controls.Add(Me.GetReport5Button)
+        Me.PanelControl1.Controls.Add(Me.GetRedoButton)
+        Me.PanelControl1.Controls.Add(Me.GetFirstButton)
+        Me.PanelControl1.Controls.Add(Me.GetLastButton)
+        Me.PanelControl1.Controls.Add(Me.GetTotalLabel)
         Me.PanelControl1.Controls.Add(Me.CheckedComboBoxEditMALZEME_CINSI)
-        Me.PanelControl1.Controls.Add(Me.LabelControl10)
+        Me.PanelControl1.Controls.Add(Me.GetFifthCountLabel)
         Me.PanelControl1.Controls.Add(Me.CheckedComboBoxEditURETICIKODU)
         Me.PanelControl1.Controls.Add(Me.LabelControl4)
         Me.PanelControl1.Controls.Add(Me.CheckedComboBoxEditDETAY)
         Me.PanelControl1.Controls.Add(Me.LabelControl5)
         Me.PanelControl1.Controls.Add(Me.CheckedComboBoxEdit1)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton14)
+        Me.PanelControl1.Controls.Add(Me.GetDeleteButton)
         Me.PanelControl1.Controls.Add(Me.checkBoxOpenPage)
-        Me.PanelControl1.Controls.Add(Me.SimpleButton16)
+        Me.PanelControl1.Controls.Add(Me.GetSearchButton)
         Me.PanelControl1.Controls.Add(Me.Label1)
         Me.PanelControl1.Controls.Add(Me.Label2)
         Me.PanelControl1.Controls.Add(Me.dateEditFirst)
@@ -695,19 +695,19 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'morePopup
         '
-        Me.morePopup.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.saveButton), New DevExpress.XtraBars.LinkPersistInfo(Me.printButton), New DevExpress.XtraBars.LinkPersistInfo(Me.clearButton), New DevExpress.XtraBars.LinkPersistInfo(Me.reloadButton)})
+        Me.morePopup.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.GetSaveButton), New DevExpress.XtraBars.LinkPersistInfo(Me.GetPrintButton), New DevExpress.XtraBars.LinkPersistInfo(Me.GetClearButton), New DevExpress.XtraBars.LinkPersistInfo(Me.reloadButton)})
         Me.morePopup.Manager = Me.MainBarManager
         Me.morePopup.Name = "morePopup"
         '
         'totalLabel
         '
-        Me.totalLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
-        Me.totalLabel.Location = New System.Drawing.Point(850, 68)
-        Me.totalLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.totalLabel.Name = "totalLabel"
-        Me.totalLabel.Size = New System.Drawing.Size(46, 16)
-        Me.totalLabel.TabIndex = 541
-        Me.totalLabel.Text = "Grup "
+        Me.GetFirstCountLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.GetFirstCountLabel.Location = New System.Drawing.Point(850, 68)
+        Me.GetFirstCountLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetFirstCountLabel.Name = "totalLabel"
+        Me.GetFirstCountLabel.Size = New System.Drawing.Size(46, 16)
+        Me.GetFirstCountLabel.TabIndex = 541
+        Me.GetFirstCountLabel.Text = "Grup "
         '
         'filterCombo
         '
@@ -723,24 +723,24 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'statusLabel
         '
-        Me.statusLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
-        Me.statusLabel.Location = New System.Drawing.Point(224, 66)
-        Me.statusLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.statusLabel.Name = "statusLabel"
-        Me.statusLabel.Size = New System.Drawing.Size(37, 16)
-        Me.statusLabel.TabIndex = 538
-        Me.statusLabel.Text = "Analiz"
+        Me.GetSecondCountLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.GetSecondCountLabel.Location = New System.Drawing.Point(224, 66)
+        Me.GetSecondCountLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetSecondCountLabel.Name = "statusLabel"
+        Me.GetSecondCountLabel.Size = New System.Drawing.Size(37, 16)
+        Me.GetSecondCountLabel.TabIndex = 538
+        Me.GetSecondCountLabel.Text = "Analiz"
         '
         'SimpleButton3
         '
-        Me.SimpleButton3.ImageOptions.Image = ImageResources.GetBitmap42()
-        Me.SimpleButton3.Location = New System.Drawing.Point(671, 63)
-        Me.SimpleButton3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton3.Name = "SimpleButton3"
-        Me.SimpleButton3.Size = New System.Drawing.Size(30, 25)
-        Me.SimpleButton3.TabIndex = 537
-        Me.SimpleButton3.TabStop = False
-        Me.SimpleButton3.ToolTip = "Filtreyi Sil"
+        Me.GetLoadButton.ImageOptions.Image = ImageResources.GetBitmap42()
+        Me.GetLoadButton.Location = New System.Drawing.Point(671, 63)
+        Me.GetLoadButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetLoadButton.Name = "SimpleButton3"
+        Me.GetLoadButton.Size = New System.Drawing.Size(30, 25)
+        Me.GetLoadButton.TabIndex = 537
+        Me.GetLoadButton.TabStop = False
+        Me.GetLoadButton.ToolTip = "Filtreyi Sil"
         '
         'MAIN_LOKASYON
         '
@@ -756,25 +756,25 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'SimpleButton2
         '
-        Me.SimpleButton2.ImageOptions.Image = CType(resources.GetObject("SimpleButton2.ImageOptions.Image"), System.Drawing.Image)
-        Me.SimpleButton2.Location = New System.Drawing.Point(745, 32)
-        Me.SimpleButton2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton2.Name = "SimpleButton2"
-        Me.SimpleButton2.Size = New System.Drawing.Size(30, 25)
-        Me.SimpleButton2.TabIndex = 535
-        Me.SimpleButton2.TabStop = False
-        Me.SimpleButton2.ToolTip = "Filtreyi Sil"
+        Me.GetReport1Button.ImageOptions.Image = CType(resources.GetObject("SimpleButton2.ImageOptions.Image"), System.Drawing.Image)
+        Me.GetReport1Button.Location = New System.Drawing.Point(745, 32)
+        Me.GetReport1Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetReport1Button.Name = "SimpleButton2"
+        Me.GetReport1Button.Size = New System.Drawing.Size(30, 25)
+        Me.GetReport1Button.TabIndex = 535
+        Me.GetReport1Button.TabStop = False
+        Me.GetReport1Button.ToolTip = "Filtreyi Sil"
         '
         'SimpleButton9
         '
-        Me.SimpleButton9.ImageOptions.Image = CType(resources.GetObject("SimpleButton9.ImageOptions.Image"), System.Drawing.Image)
-        Me.SimpleButton9.Location = New System.Drawing.Point(708, 32)
-        Me.SimpleButton9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton9.Name = "SimpleButton9"
-        Me.SimpleButton9.Size = New System.Drawing.Size(30, 25)
-        Me.SimpleButton9.TabIndex = 534
-        Me.SimpleButton9.TabStop = False
-        Me.SimpleButton9.ToolTip = "Filtreyi Sil"
+        Me.GetShowButton.ImageOptions.Image = CType(resources.GetObject("SimpleButton9.ImageOptions.Image"), System.Drawing.Image)
+        Me.GetShowButton.Location = New System.Drawing.Point(708, 32)
+        Me.GetShowButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetShowButton.Name = "SimpleButton9"
+        Me.GetShowButton.Size = New System.Drawing.Size(30, 25)
+        Me.GetShowButton.TabIndex = 534
+        Me.GetShowButton.TabStop = False
+        Me.GetShowButton.ToolTip = "Filtreyi Sil"
         '
         'ANALIZ
         '
@@ -792,116 +792,116 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'SimpleButton1
         '
-        Me.SimpleButton1.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SimpleButton1.Appearance.Options.UseFont = True
-        Me.SimpleButton1.ImageOptions.Image = ImageResources.GetBitmap055()
-        Me.SimpleButton1.Location = New System.Drawing.Point(1174, 134)
-        Me.SimpleButton1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton1.Name = "SimpleButton1"
-        Me.SimpleButton1.Size = New System.Drawing.Size(135, 34)
-        Me.SimpleButton1.TabIndex = 532
-        Me.SimpleButton1.Text = "Yenile"
+        Me.GetCancelButton.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetCancelButton.Appearance.Options.UseFont = True
+        Me.GetCancelButton.ImageOptions.Image = ImageResources.GetBitmap055()
+        Me.GetCancelButton.Location = New System.Drawing.Point(1174, 134)
+        Me.GetCancelButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetCancelButton.Name = "SimpleButton1"
+        Me.GetCancelButton.Size = New System.Drawing.Size(135, 34)
+        Me.GetCancelButton.TabIndex = 532
+        Me.GetCancelButton.Text = "Yenile"
         '
         'LabelControl7
         '
-        Me.LabelControl7.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
-        Me.LabelControl7.Location = New System.Drawing.Point(850, 143)
-        Me.LabelControl7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.LabelControl7.Name = "LabelControl7"
-        Me.LabelControl7.Size = New System.Drawing.Size(42, 16)
-        Me.LabelControl7.TabIndex = 531
-        Me.LabelControl7.Text = "Durum"
+        Me.GetThirdCountLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.GetThirdCountLabel.Location = New System.Drawing.Point(850, 143)
+        Me.GetThirdCountLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetThirdCountLabel.Name = "LabelControl7"
+        Me.GetThirdCountLabel.Size = New System.Drawing.Size(42, 16)
+        Me.GetThirdCountLabel.TabIndex = 531
+        Me.GetThirdCountLabel.Text = "Durum"
         '
         'CheckEdit1
         '
-        Me.CheckEdit1.EditValue = True
-        Me.CheckEdit1.Location = New System.Drawing.Point(476, 162)
-        Me.CheckEdit1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.CheckEdit1.MenuManager = Me.MainBarManager
-        Me.CheckEdit1.Name = "CheckEdit1"
-        Me.CheckEdit1.Properties.Caption = "Kapanmış Hareketler"
-        Me.CheckEdit1.Size = New System.Drawing.Size(178, 24)
+        Me.GetMergeCheck.EditValue = True
+        Me.GetMergeCheck.Location = New System.Drawing.Point(476, 162)
+        Me.GetMergeCheck.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetMergeCheck.MenuManager = Me.MainBarManager
+        Me.GetMergeCheck.Name = "CheckEdit1"
+        Me.GetMergeCheck.Properties.Caption = "Kapanmış Hareketler"
+        Me.GetMergeCheck.Size = New System.Drawing.Size(178, 24)
         ToolTipTitleItem1.Text = "Bilgilendirme"
         ToolTipItem1.LeftIndent = 6
         ToolTipItem1.Text = "Hareket Ara Butonuyla Birlikte Kullanılır"
         SuperToolTip1.Items.Add(ToolTipTitleItem1)
         SuperToolTip1.Items.Add(ToolTipItem1)
-        Me.CheckEdit1.SuperTip = SuperToolTip1
-        Me.CheckEdit1.TabIndex = 529
+        Me.GetMergeCheck.SuperTip = SuperToolTip1
+        Me.GetMergeCheck.TabIndex = 529
         '
         'SimpleButton6
         '
-        Me.SimpleButton6.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.SimpleButton6.Appearance.Options.UseFont = True
-        Me.SimpleButton6.ImageOptions.Image = ImageResources.GetBitmap593()
-        Me.SimpleButton6.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
-        Me.SimpleButton6.Location = New System.Drawing.Point(187, 63)
-        Me.SimpleButton6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton6.Name = "SimpleButton6"
-        Me.SimpleButton6.Size = New System.Drawing.Size(30, 27)
-        Me.SimpleButton6.TabIndex = 528
-        Me.SimpleButton6.TabStop = False
+        Me.GetReport4Button.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GetReport4Button.Appearance.Options.UseFont = True
+        Me.GetReport4Button.ImageOptions.Image = ImageResources.GetBitmap593()
+        Me.GetReport4Button.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.GetReport4Button.Location = New System.Drawing.Point(187, 63)
+        Me.GetReport4Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetReport4Button.Name = "SimpleButton6"
+        Me.GetReport4Button.Size = New System.Drawing.Size(30, 27)
+        Me.GetReport4Button.TabIndex = 528
+        Me.GetReport4Button.TabStop = False
         '
         'SimpleButton5
         '
-        Me.SimpleButton5.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.SimpleButton5.Appearance.Options.UseFont = True
-        Me.SimpleButton5.ImageOptions.Image = ImageResources.GetBitmap643()
-        Me.SimpleButton5.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
-        Me.SimpleButton5.Location = New System.Drawing.Point(149, 63)
-        Me.SimpleButton5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton5.Name = "SimpleButton5"
-        Me.SimpleButton5.Size = New System.Drawing.Size(30, 27)
-        Me.SimpleButton5.TabIndex = 527
-        Me.SimpleButton5.TabStop = False
+        Me.GetReport5Button.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GetReport5Button.Appearance.Options.UseFont = True
+        Me.GetReport5Button.ImageOptions.Image = ImageResources.GetBitmap643()
+        Me.GetReport5Button.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.GetReport5Button.Location = New System.Drawing.Point(149, 63)
+        Me.GetReport5Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetReport5Button.Name = "SimpleButton5"
+        Me.GetReport5Button.Size = New System.Drawing.Size(30, 27)
+        Me.GetReport5Button.TabIndex = 527
+        Me.GetReport5Button.TabStop = False
         '
         'SimpleButton4
         '
-        Me.SimpleButton4.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.SimpleButton4.Appearance.Options.UseFont = True
-        Me.SimpleButton4.ImageOptions.Image = ImageResources.GetBitmap593()
-        Me.SimpleButton4.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
-        Me.SimpleButton4.Location = New System.Drawing.Point(187, 31)
-        Me.SimpleButton4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton4.Name = "SimpleButton4"
-        Me.SimpleButton4.Size = New System.Drawing.Size(30, 27)
-        Me.SimpleButton4.TabIndex = 526
-        Me.SimpleButton4.TabStop = False
+        Me.GetRedoButton.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GetRedoButton.Appearance.Options.UseFont = True
+        Me.GetRedoButton.ImageOptions.Image = ImageResources.GetBitmap593()
+        Me.GetRedoButton.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.GetRedoButton.Location = New System.Drawing.Point(187, 31)
+        Me.GetRedoButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetRedoButton.Name = "SimpleButton4"
+        Me.GetRedoButton.Size = New System.Drawing.Size(30, 27)
+        Me.GetRedoButton.TabIndex = 526
+        Me.GetRedoButton.TabStop = False
         '
         'SimpleButton7
         '
-        Me.SimpleButton7.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.SimpleButton7.Appearance.Options.UseFont = True
-        Me.SimpleButton7.ImageOptions.Image = ImageResources.GetBitmap643()
-        Me.SimpleButton7.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
-        Me.SimpleButton7.Location = New System.Drawing.Point(149, 31)
-        Me.SimpleButton7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton7.Name = "SimpleButton7"
-        Me.SimpleButton7.Size = New System.Drawing.Size(30, 27)
-        Me.SimpleButton7.TabIndex = 525
-        Me.SimpleButton7.TabStop = False
+        Me.GetFirstButton.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GetFirstButton.Appearance.Options.UseFont = True
+        Me.GetFirstButton.ImageOptions.Image = ImageResources.GetBitmap643()
+        Me.GetFirstButton.ImageOptions.Location = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.GetFirstButton.Location = New System.Drawing.Point(149, 31)
+        Me.GetFirstButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetFirstButton.Name = "SimpleButton7"
+        Me.GetFirstButton.Size = New System.Drawing.Size(30, 27)
+        Me.GetFirstButton.TabIndex = 525
+        Me.GetFirstButton.TabStop = False
         '
         'SimpleButton8
         '
-        Me.SimpleButton8.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.SimpleButton8.Appearance.Options.UseFont = True
-        Me.SimpleButton8.ImageOptions.Image = ImageResources.GetBitmap0052()
-        Me.SimpleButton8.Location = New System.Drawing.Point(1174, 92)
-        Me.SimpleButton8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton8.Name = "SimpleButton8"
-        Me.SimpleButton8.Size = New System.Drawing.Size(135, 34)
-        Me.SimpleButton8.TabIndex = 524
-        Me.SimpleButton8.Text = "Filtreyi Temizle"
+        Me.GetLastButton.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GetLastButton.Appearance.Options.UseFont = True
+        Me.GetLastButton.ImageOptions.Image = ImageResources.GetBitmap0052()
+        Me.GetLastButton.Location = New System.Drawing.Point(1174, 92)
+        Me.GetLastButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetLastButton.Name = "SimpleButton8"
+        Me.GetLastButton.Size = New System.Drawing.Size(135, 34)
+        Me.GetLastButton.TabIndex = 524
+        Me.GetLastButton.Text = "Filtreyi Temizle"
         '
         'LabelControl6
         '
-        Me.LabelControl6.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
-        Me.LabelControl6.Location = New System.Drawing.Point(850, 101)
-        Me.LabelControl6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.LabelControl6.Name = "LabelControl6"
-        Me.LabelControl6.Size = New System.Drawing.Size(54, 16)
-        Me.LabelControl6.TabIndex = 523
-        Me.LabelControl6.Text = "Malzeme"
+        Me.GetTotalLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.GetTotalLabel.Location = New System.Drawing.Point(850, 101)
+        Me.GetTotalLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetTotalLabel.Name = "LabelControl6"
+        Me.GetTotalLabel.Size = New System.Drawing.Size(54, 16)
+        Me.GetTotalLabel.TabIndex = 523
+        Me.GetTotalLabel.Text = "Malzeme"
         '
         'CheckedComboBoxEditMALZEME_CINSI
         '
@@ -917,13 +917,13 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'LabelControl10
         '
-        Me.LabelControl10.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
-        Me.LabelControl10.Location = New System.Drawing.Point(224, 132)
-        Me.LabelControl10.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Size = New System.Drawing.Size(43, 16)
-        Me.LabelControl10.TabIndex = 521
-        Me.LabelControl10.Text = "Detay"
+        Me.GetFifthCountLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
+        Me.GetFifthCountLabel.Location = New System.Drawing.Point(224, 132)
+        Me.GetFifthCountLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetFifthCountLabel.Name = "LabelControl10"
+        Me.GetFifthCountLabel.Size = New System.Drawing.Size(43, 16)
+        Me.GetFifthCountLabel.TabIndex = 521
+        Me.GetFifthCountLabel.Text = "Detay"
         '
         'CheckedComboBoxEditURETICIKODU
         '
@@ -983,14 +983,14 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'SimpleButton14
         '
-        Me.SimpleButton14.ImageOptions.Image = ImageResources.GetBitmap14()
-        Me.SimpleButton14.Location = New System.Drawing.Point(671, 32)
-        Me.SimpleButton14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton14.Name = "SimpleButton14"
-        Me.SimpleButton14.Size = New System.Drawing.Size(30, 25)
-        Me.SimpleButton14.TabIndex = 515
-        Me.SimpleButton14.TabStop = False
-        Me.SimpleButton14.ToolTip = "Filtreyi Sil"
+        Me.GetDeleteButton.ImageOptions.Image = ImageResources.GetBitmap14()
+        Me.GetDeleteButton.Location = New System.Drawing.Point(671, 32)
+        Me.GetDeleteButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetDeleteButton.Name = "SimpleButton14"
+        Me.GetDeleteButton.Size = New System.Drawing.Size(30, 25)
+        Me.GetDeleteButton.TabIndex = 515
+        Me.GetDeleteButton.TabStop = False
+        Me.GetDeleteButton.ToolTip = "Filtreyi Sil"
         '
         'checkBoxOpenPage
         '
@@ -1011,12 +1011,12 @@ Partial Public NotInheritable Class ReportFilterForm11
         '
         'SimpleButton16
         '
-        Me.SimpleButton16.Location = New System.Drawing.Point(43, 95)
-        Me.SimpleButton16.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SimpleButton16.Name = "SimpleButton16"
-        Me.SimpleButton16.Size = New System.Drawing.Size(98, 27)
-        Me.SimpleButton16.TabIndex = 98
-        Me.SimpleButton16.Text = "Zaman Aralığı"
+        Me.GetSearchButton.Location = New System.Drawing.Point(43, 95)
+        Me.GetSearchButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.GetSearchButton.Name = "SimpleButton16"
+        Me.GetSearchButton.Size = New System.Drawing.Size(98, 27)
+        Me.GetSearchButton.TabIndex = 98
+        Me.GetSearchButton.Text = "Zaman Aralığı"
         '
         'Label1
         '
@@ -1122,7 +1122,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.SplitContainerControl1.Panel2.ResumeLayout(False)
         CType(Me.SplitContainerControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainerControl1.ResumeLayout(False)
-        CType(Me.lookupEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetPeriodLookUp.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
         CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1133,7 +1133,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         CType(Me.filterCombo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MAIN_LOKASYON.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ANALIZ.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CheckEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetMergeCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckedComboBoxEditMALZEME_CINSI.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckedComboBoxEditURETICIKODU.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckedComboBoxEditDETAY.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1162,7 +1162,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Friend RightDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents ToolbarAramaBox As DevExpress.XtraBars.BarEditItem
     Friend WithEvents AramaBoxEditor As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents progressBarItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents kytcek As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents DurumGostergesi As DevExpress.XtraBars.BarEditItem
     Friend WithEvents RepositoryItemProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
@@ -1187,7 +1187,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Friend WithEvents MalzemeAramaEditorSecLabel As DevExpress.XtraBars.BarEditItem
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
-    Friend WithEvents lookupEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetPeriodLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
@@ -1207,33 +1207,33 @@ Partial Public NotInheritable Class ReportFilterForm11
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents moreButton As DevExpress.XtraEditors.DropDownButton
     Friend WithEvents morePopup As DevExpress.XtraBars.PopupMenu
-    Friend WithEvents totalLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetFirstCountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents filterCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents statusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetSecondCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetLoadButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MAIN_LOKASYON As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SimpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetReport1Button As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetShowButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ANALIZ As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SimpleButton5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SimpleButton7 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetCancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetThirdCountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetMergeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetReport4Button As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetReport5Button As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetRedoButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetFirstButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetLastButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetTotalLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckedComboBoxEditMALZEME_CINSI As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GetFifthCountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckedComboBoxEditURETICIKODU As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckedComboBoxEditDETAY As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CheckedComboBoxEdit1 As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents SimpleButton14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetDeleteButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents checkBoxOpenPage As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents SimpleButton16 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GetSearchButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents dateEditFirst As DevExpress.XtraEditors.DateEdit

@@ -10,8 +10,8 @@ Partial Public NotInheritable Class ReportFilterForm11
     ''' </summary>
     Private WithEvents MainSplitter As DevExpress.XtraEditors.SplitContainerControl
     Private WithEvents ImageIcons As ImageList
-    Private WithEvents ResultGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Private WithEvents ResultGrid As DevExpress.XtraGrid.GridControl
+    Private WithEvents GetResultView As DevExpress.XtraGrid.Views.Grid.GridView
+    Private WithEvents GetResultGrid As DevExpress.XtraGrid.GridControl
     Private WithEvents DetailTabs As DevExpress.XtraTab.XtraTabControl
     Private WithEvents DetailTabPage As DevExpress.XtraTab.XtraTabPage
     Private WithEvents FolderTree As TreeView
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private WithEvents CategoryCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Private WithEvents RunButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents IncludeArchivedCheck As DevExpress.XtraEditors.CheckEdit
-    Private WithEvents ClearButton As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents GetClearButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents StartDateCaption As Label
     Private WithEvents EndDateCaption As Label
     Private WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private WithEvents RegionCaption As DevExpress.XtraEditors.LabelControl
     Private WithEvents StatusCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Private WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
-    Private WithEvents PrintButton As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents GetPrintButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     Private WithEvents SortDescMenuItem As ToolStripMenuItem
     Private WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
     Private WithEvents FilterMenuItem As ToolStripMenuItem
-    Private WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
+    Private WithEvents GetSaveButton As DevExpress.XtraEditors.SimpleButton
     Private WithEvents ExportLabel As DevExpress.XtraEditors.LabelControl
     Private WithEvents CustomerLookUp As DevExpress.XtraEditors.LookUpEdit
     Private WithEvents ExcelButton As DevExpress.XtraEditors.SimpleButton

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ReportFilterForm9
     Friend WithEvents GetTextField48 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GetCaptionLabel26 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GetCaptionLabel02 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetProgressBar13 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents ProgressBar13 As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents GetActionButton30 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GetActionButton23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GetActionButton09 As DevExpress.XtraEditors.SimpleButton

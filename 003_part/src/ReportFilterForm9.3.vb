@@ -15,7 +15,7 @@ Partial Public NotInheritable Class ReportFilterForm9
         ' loops lets queued clicks through, and a second click would start another export over the
         ' same open files. The outer Finally re-enables it on every path, including the early Exit
         ' Sub returns.
-        ActionButton15.Enabled = False
+        GetActionButton16.Enabled = False
 
         ' _formTitle holds the separator placed between every field of every line. It is read once
         ' here, so editing the box during the run has no effect.
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             totalQty = 0
 
                             ' riporta il n° di record letti
-                            CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143703752)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
+                            GetCaptionLabel47.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143703752)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
 
                             ' A row with a zero state, an empty value in the next column or an
                             ' empty header code is skipped, and a warning is appended. The Else
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                         ' When OptionCheck57 is checked, an original state of -1
                                         ' puts a fixed value in the flag field instead of the
                                         ' mapped 0, and the total is negated further down.
-                                        If OptionCheck57.Checked And orderState = -1 Then
+                                        If GetOptionCheck57.Checked And orderState = -1 Then
                                             headerLine &= CallerVerifier.GetString2(-1144101506) & _formTitle
                                         Else
                                             ' Only the first character is kept. For 0 and 1 that
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                                 ' includes the line for the second code, even if
                                                 ' that line's own quantity is not zero. The row
                                                 ' still counts in matchCount.
-                                                If Not (chkSkipZeroQty.Checked And detailRow(CallerVerifier.GetString2(-1143703405)) = 0) Then
+                                                If Not (GetOptionCheck42.Checked And detailRow(CallerVerifier.GetString2(-1143703405)) = 0) Then
 
                                                     ' A detail row can give up to two lines, one per
                                                     ' code column, each with its own quantity column.
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                             ' The sign is flipped only on the header total, after
                                             ' all lines are summed. The detail lines keep the
                                             ' signs they were written with.
-                                            If OptionCheck57.Checked And orderState = -1 Then
+                                            If GetOptionCheck57.Checked And orderState = -1 Then
                                                 totalQty = totalQty * -1
                                             End If
 
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                             ' are already written, the line number is already
                                             ' consumed, and the optional pairs below are still
                                             ' written.
-                                            If Not (chkSkipZeroQty.Checked And totalQty = 0) Then ordersWriter.WriteLine(headerLine)
+                                            If Not (GetOptionCheck42.Checked And totalQty = 0) Then ordersWriter.WriteLine(headerLine)
 
                                             ' An extra pair of lines is written when both numeric
                                             ' columns are non-zero and the second code is present.
@@ -433,7 +433,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             ProgressBar13.Update()
 
                             ' riporta il n° di record letti
-                            CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143702582)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
+                            GetCaptionLabel47.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143702582)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
 
                             If noteRow(CallerVerifier.GetString2(-1143702593)) <> 0 Then
                                 If Not AppHelper.IsNullOrEmptyValue(noteRow(CallerVerifier.GetString2(-1143702642))) Then
@@ -562,7 +562,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             ProgressBar13.Update()
 
                             ' riporta il n° di record letti
-                            CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143701864)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
+                            GetCaptionLabel47.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143701864)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
 
                             If Not AppHelper.IsNullOrEmptyValue(customerRow(CallerVerifier.GetString2(-1144904570))) Then
 
@@ -626,7 +626,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             totalQty = 0
 
                             Application.DoEvents()
-                            CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143701560)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
+                            GetCaptionLabel47.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143701560)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
 
                             If ruleRow(CallerVerifier.GetString2(-1143701621)) <> 0 Then
                                 If Not AppHelper.IsNullOrEmptyValue(ruleRow(CallerVerifier.GetString2(-1143701603))) Then
@@ -849,7 +849,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             ProgressBar13.Update()
                             Application.DoEvents()
 
-                            CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143717224)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
+                            GetCaptionLabel47.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143717224)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
 
                             If contractRow(CallerVerifier.GetString2(-1143717303)) <> 0 Then
                                 If Not AppHelper.IsNullOrEmptyValue(contractRow(CallerVerifier.GetString2(-1143702642))) Then
@@ -961,7 +961,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             ProgressBar13.PerformStep()
                             ProgressBar13.Update()
 
-                            CaptionLabel12.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143716504)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
+                            GetCaptionLabel47.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143716504)), ProgressBar13.EditValue, ProgressBar13.Properties.Maximum)
 
                             If Not AppHelper.IsNullOrEmptyValue(ruleCustomerRow(CallerVerifier.GetString2(-1144904570))) Then
 
@@ -1044,8 +1044,8 @@ Partial Public NotInheritable Class ReportFilterForm9
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143716184)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
 
-                If Not OptionCheck42.Checked Then
-                    If OptionCheck43.Checked Then
+                If Not GetOptionCheck43.Checked Then
+                    If GetOptionCheck58.Checked Then
                         AppHelper.OpenFileIfNotEmpty(TextField10.Text)
                         AppHelper.OpenFileIfNotEmpty(TextField24.Text)
                         AppHelper.OpenFileIfNotEmpty(TextField40.Text)
@@ -1059,7 +1059,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                     AppHelper.MergeFilesToFile(CallerVerifier.GetString2(-1143716307), New List(Of String)(New String() {TextField10.Text, TextField40.Text}), CallerVerifier.GetString2(-1144504645), False)
                     AppHelper.MergeFilesToFile(CallerVerifier.GetString2(-1143716346), New List(Of String)(New String() {TextField24.Text, TextField37.Text}), CallerVerifier.GetString2(-1144504645), False)
 
-                    If OptionCheck43.Checked Then
+                    If GetOptionCheck58.Checked Then
                         ' Only the merged outputs are opened here, not the four separate files.
                         AppHelper.OpenFileIfNotEmpty(CallerVerifier.GetString2(-1143716307))
                         AppHelper.OpenFileIfNotEmpty(CallerVerifier.GetString2(-1143716346))
@@ -1078,7 +1078,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 
             ' This runs on every path, including the early returns after a failed import, so the
             ' final alert appears even when nothing was exported.
-            ActionButton15.Enabled = True
+            GetActionButton16.Enabled = True
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143715854)), 5000)
 
         End Try

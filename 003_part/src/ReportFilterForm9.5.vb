@@ -26,15 +26,15 @@ Partial Class ReportFilterForm9
             Dim secondDetailKeys As Object()
             If GetOptionCheck51().Checked Then
                 If _dataTableCache2 IsNot Nothing And _dataTableCache4 IsNot Nothing And _dataTableCache3 IsNot Nothing And _dataTableCache1 IsNot Nothing Then
-                    GetProgressBar13().Properties.Step = 1
-                    GetProgressBar13().Properties.PercentView = True
-                    GetProgressBar13().Properties.Maximum = _dataTableCache3.Rows.Count
-                    GetProgressBar13().Properties.Minimum = 0
-                    GetProgressBar13().EditValue = 0
+                    ProgressBar13().Properties.Step = 1
+                    ProgressBar13().Properties.PercentView = True
+                    ProgressBar13().Properties.Maximum = _dataTableCache3.Rows.Count
+                    ProgressBar13().Properties.Minimum = 0
+                    ProgressBar13().EditValue = 0
                     For Each sourceRow As DataRow In _dataTableCache3.Rows
-                        GetProgressBar13().PerformStep()
-                        GetProgressBar13().Update()
-                        GetCaptionLabel12().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143722057)), GetProgressBar13().EditValue, GetProgressBar13().Properties.Maximum)
+                        ProgressBar13().PerformStep()
+                        ProgressBar13().Update()
+                        GetCaptionLabel12().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143722057)), ProgressBar13().EditValue, ProgressBar13().Properties.Maximum)
                         If AppHelper.IsNullOrEmptyValue(sourceRow(CallerVerifier.GetString2(-1144227789))) Then
                             _errorText += CallerVerifier.GetString2(-1143722168) & sourceRow(CallerVerifier.GetString2(-1144123753))
                             Return False
@@ -122,19 +122,19 @@ Partial Class ReportFilterForm9
                 End If
             End If
             If GetOptionCheck53().Checked Then
-                GetProgressBar13().Properties.Step = 1
-                GetProgressBar13().Properties.PercentView = True
+                ProgressBar13().Properties.Step = 1
+                ProgressBar13().Properties.PercentView = True
                 ' This pass repeats the first one against the other four tables. Its error
                 ' messages come from separate keys, so each pass can word its errors differently.
                 If _dataTableCache11 IsNot Nothing And _dataTableCache13 IsNot Nothing And _dataTableCache12 IsNot Nothing And _dataTableCache10 IsNot Nothing Then
-                    GetProgressBar13().Properties.Maximum = _dataTableCache12.Rows.Count
-                    GetProgressBar13().Properties.Minimum = 0
-                    GetProgressBar13().EditValue = 0
+                    ProgressBar13().Properties.Maximum = _dataTableCache12.Rows.Count
+                    ProgressBar13().Properties.Minimum = 0
+                    ProgressBar13().EditValue = 0
                     For Each sourceRow As DataRow In _dataTableCache12.Rows
-                        GetProgressBar13().PerformStep()
-                        GetProgressBar13().Update()
+                        ProgressBar13().PerformStep()
+                        ProgressBar13().Update()
                         Application.DoEvents()
-                        GetCaptionLabel12().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143721299)), GetProgressBar13().EditValue, GetProgressBar13().Properties.Maximum)
+                        GetCaptionLabel12().Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143721299)), ProgressBar13().EditValue, ProgressBar13().Properties.Maximum)
                         If AppHelper.IsNullOrEmptyValue(sourceRow(CallerVerifier.GetString2(-1144227789))) Then
                             _errorText += CallerVerifier.GetString2(-1143722168) & sourceRow(CallerVerifier.GetString2(-1144123753))
                             Return False

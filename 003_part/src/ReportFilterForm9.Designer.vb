@@ -73,7 +73,7 @@ Partial NotInheritable Class ReportFilterForm9
         GetTextField10 = New DevExpress.XtraEditors.TextEdit()
         GetCaptionLabel11 = New DevExpress.XtraEditors.LabelControl()
         GetCaptionLabel12 = New DevExpress.XtraEditors.LabelControl()
-        GetProgressBar13 = New DevExpress.XtraEditors.ProgressBarControl()
+        ProgressBar13 = New DevExpress.XtraEditors.ProgressBarControl()
         GetActionButton14 = New DevExpress.XtraEditors.SimpleButton()
         GetActionButton15 = New DevExpress.XtraEditors.SimpleButton()
         GetGroupPanel19 = New DevExpress.XtraEditors.GroupControl()
@@ -119,7 +119,7 @@ Partial NotInheritable Class ReportFilterForm9
         GetGroupPanel08().SuspendLayout()
         CType((GetTextField24().Properties), System.ComponentModel.ISupportInitialize).BeginInit()
         CType((GetTextField10().Properties), System.ComponentModel.ISupportInitialize).BeginInit()
-        CType((GetProgressBar13().Properties), System.ComponentModel.ISupportInitialize).BeginInit()
+        CType((ProgressBar13().Properties), System.ComponentModel.ISupportInitialize).BeginInit()
         CType((GetGroupPanel19()), System.ComponentModel.ISupportInitialize).BeginInit()
         GetGroupPanel19().SuspendLayout()
         CType((GetTabHost20()), System.ComponentModel.ISupportInitialize).BeginInit()
@@ -476,13 +476,13 @@ Partial NotInheritable Class ReportFilterForm9
         GetCaptionLabel12().Size = New Size(36, 13)
         GetCaptionLabel12().TabIndex = 116
         GetCaptionLabel12().Text = CallerVerifier.GetString2(-1144882611)
-        GetProgressBar13().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
-        GetProgressBar13().Location = New Point(5, 656)
-        GetProgressBar13().Name = CallerVerifier.GetString2(-1144059274)
-        GetProgressBar13().Properties.ShowTitle = True
-        GetProgressBar13().Properties.Step = 1
-        GetProgressBar13().Size = New Size(952, 31)
-        GetProgressBar13().TabIndex = 115
+        ProgressBar13().Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+        ProgressBar13().Location = New Point(5, 656)
+        ProgressBar13().Name = CallerVerifier.GetString2(-1144059274)
+        ProgressBar13().Properties.ShowTitle = True
+        ProgressBar13().Properties.Step = 1
+        ProgressBar13().Size = New Size(952, 31)
+        ProgressBar13().TabIndex = 115
         GetActionButton14().ImageOptions.Image = ImageResources.GetBitmap090()
         GetActionButton14().Location = New Point(15, 412)
         GetActionButton14().Name = CallerVerifier.GetString2(-1144102569)
@@ -629,7 +629,7 @@ Partial NotInheritable Class ReportFilterForm9
         Controls.Add(GetOptionCheck42())
         Controls.Add(GetGroupPanel35())
         Controls.Add(GetGroupPanel19())
-        Controls.Add(GetProgressBar13())
+        Controls.Add(ProgressBar13())
         Controls.Add(GetActionButton14())
         Controls.Add(GetActionButton15())
         Controls.Add(GetGroupPanel08())
@@ -668,7 +668,7 @@ Partial NotInheritable Class ReportFilterForm9
         GetGroupPanel08().PerformLayout()
         CType((GetTextField24().Properties), System.ComponentModel.ISupportInitialize).EndInit()
         CType((GetTextField10().Properties), System.ComponentModel.ISupportInitialize).EndInit()
-        CType((GetProgressBar13().Properties), System.ComponentModel.ISupportInitialize).EndInit()
+        CType((ProgressBar13().Properties), System.ComponentModel.ISupportInitialize).EndInit()
         CType((GetGroupPanel19()), System.ComponentModel.ISupportInitialize).EndInit()
         GetGroupPanel19().ResumeLayout(False)
         CType((GetTabHost20()), System.ComponentModel.ISupportInitialize).EndInit()

@@ -43,7 +43,7 @@ Partial Public NotInheritable Class SettingsForm
     Friend WithEvents AmountEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents NotesEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents DateEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AttachmentPathEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents StatusEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ReferenceEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DetailLabel2 As DevExpress.XtraEditors.LabelControl

@@ -141,13 +141,13 @@ Partial Public NotInheritable Class SettingsForm
                 ' The lookup value is appended to the query text.
                 CategoryLookUp().EditValue = DataAccess.QueryIntWithConnectionString(CStr(CallerVerifier.GetString2(-1142513271) & ThemeLookUp().EditValue), _connectionString, 30, True)
                 ContactEdit().EditValue = DataAccess.QueryStringWithConnectionString(CStr(CallerVerifier.GetString2(-1142512948) & ThemeLookUp().EditValue), _connectionString, True)
-                SecondContactEdit().EditValue = DataAccess.QueryStringWithConnectionString(CStr(CallerVerifier.GetString2(-1142512971) & ThemeLookUp().EditValue), _connectionString, True)
+                OwnerEdit().EditValue = DataAccess.QueryStringWithConnectionString(CStr(CallerVerifier.GetString2(-1142512971) & ThemeLookUp().EditValue), _connectionString, True)
             Else
                 ' With no valid theme selection, the dependent fields are cleared rather than left
                 ' holding values from an earlier selection.
                 CategoryLookUp().EditValue = DBNull.Value
                 ContactEdit().EditValue = String.Empty
-                SecondContactEdit().EditValue = String.Empty
+                OwnerEdit().EditValue = String.Empty
             End If
         Catch ex As Exception
         End Try

@@ -77,7 +77,7 @@ Partial Public NotInheritable Class SettingsForm
         Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
         Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
         Me.NotesEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.DateEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AttachmentPathEdit = New DevExpress.XtraEditors.TextEdit()
         Me.StatusEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ReferenceEdit = New DevExpress.XtraEditors.TextEdit()
         Me.DetailLabel2 = New DevExpress.XtraEditors.LabelControl()
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class SettingsForm
         Me.AmountEdit.Name = "AmountEdit"
         Me.CloseButton.Name = "CloseButton"
         Me.NotesEdit.Name = "NotesEdit"
-        Me.DateEdit.Name = "DateEdit"
+        Me.AttachmentPathEdit.Name = "DateEdit"
         Me.StatusEdit.Name = "StatusEdit"
         Me.ReferenceEdit.Name = "ReferenceEdit"
         Me.DetailLabel2.Name = "DetailLabel2"
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class SettingsForm
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.OkButton, Me.TitleLabel, Me.NameEdit, Me.CancelButton, Me.HelpButton, Me.ApplyButton, _
             Me.RefreshButton, Me.CodeEdit, Me.DescriptionEdit, Me.CodeLabel, Me.AmountEdit, Me.CloseButton, _
-            Me.NotesEdit, Me.DateEdit, Me.StatusEdit, Me.ReferenceEdit, Me.DetailLabel2, Me.SummaryLabel, _
+            Me.NotesEdit, Me.AttachmentPathEdit, Me.StatusEdit, Me.ReferenceEdit, Me.DetailLabel2, Me.SummaryLabel, _
             Me.TotalLabel, Me.BalanceLabel, Me.DetailsGroup, Me.ReasonLabel, Me.ValueLabel, Me.FilterGroup, _
             Me.PeriodLabel, Me.CategoryLookUp, Me.SearchButton, Me.UnitLabel, Me.OwnerEdit, Me.InfoLabel, _
             Me.ContactEdit, Me.OptionsGroup2, Me.PhoneEdit, Me.PhoneLabel, Me.EmailEdit, Me.AddressEdit, _

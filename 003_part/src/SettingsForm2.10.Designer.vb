@@ -68,7 +68,7 @@ NotInheritable Partial Class SettingsForm2
     Friend WithEvents spinEdit62 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents simpleButton57 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit139 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents comboBoxEdit2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Combo1 As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents checkEdit42 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents label117 As Windows.Forms.Label
     Friend WithEvents label118 As Windows.Forms.Label
@@ -76,9 +76,9 @@ NotInheritable Partial Class SettingsForm2
     Friend WithEvents checkEdit43 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents checkEdit44 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents checkEdit45 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents lookUpEdit28 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Lookup2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents label119 As Windows.Forms.Label
-    Friend WithEvents lookUpEdit29 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit51 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl128 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl129 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label120 As Windows.Forms.Label

@@ -3,7 +3,7 @@ Partial NotInheritable Class SettingsForm2
 
     Friend WithEvents groupControl45 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents label121 As System.Windows.Forms.Label
-    Friend WithEvents lookUpEdit30 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents colorEdit61 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents label122 As System.Windows.Forms.Label
     Friend WithEvents checkEdit46 As DevExpress.XtraEditors.CheckEdit
@@ -74,7 +74,7 @@ Partial NotInheritable Class SettingsForm2
     Friend WithEvents labelControl136 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents textEdit157 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents groupControl47 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents lookUpEdit31 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetFirstLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl137 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit32 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit78 As DevExpress.XtraEditors.LookUpEdit
 End Class

@@ -37,7 +37,7 @@ Partial Class SettingsForm2
     Friend WithEvents ThemeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ThemeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LanguageLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LanguageLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSecondLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ServerSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents ServerGridView As DevExpress.XtraGrid.Views.Grid.GridView

@@ -5,7 +5,7 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class SettingsForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents CategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetThirdLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents RegionLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TitleLabel2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SaveButtonItem2 As DevExpress.XtraBars.BarButtonItem
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents CommentTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ExportButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CommentLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GroupLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetFourthLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents GroupLabel As System.Windows.Forms.Label
     Friend WithEvents ProviderTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ProviderLabel As DevExpress.XtraEditors.LabelControl

@@ -80,9 +80,9 @@ Partial Class SettingsForm2
     Friend WithEvents labelControl27 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookUpEdit9 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit80 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl29 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit82 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents barButtonItem3 As DevExpress.XtraBars.BarButtonItem
 
 End Class

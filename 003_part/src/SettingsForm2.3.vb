@@ -20,8 +20,8 @@ Partial Public NotInheritable Class SettingsForm2
             ' goes to the "Second" label and _lastSearchText to the "First" one, both here and
             ' again further down. If either value were Nothing, .Length would throw and jump to
             ' the Catch, leaving every list below unbound.
-            If _pendingLookupValue.Length > 0 Then GetSecondLabel.Text = _pendingLookupValue
-            If _lastSearchText.Length > 0 Then GetFirstLabel.Text = _lastSearchText
+            If _pendingLookupValue.Length > 0 Then labelControl130.Text = _pendingLookupValue
+            If _lastSearchText.Length > 0 Then labelControl131.Text = _lastSearchText
 
             ' The Tag keeps the source string after binding, and the next line reads it back as
             ' the source to bind from. ThemeLookUp and CompareThemeLookUp get the same string and
@@ -37,10 +37,10 @@ Partial Public NotInheritable Class SettingsForm2
 
             ' The three status lists share one source built around DataAccess.AppDataFolderName,
             ' so they always list the same options.
-            FirstStatusLookUp.Tag = (CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488)) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(FirstStatusLookUp, CStr(FirstStatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
-            SecondStatusLookUp.Tag = (CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488)) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(SecondStatusLookUp, CStr(SecondStatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            lookUpEdit51.Tag = (CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488)) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(lookUpEdit51, CStr(lookUpEdit51.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            _lookUpEdit1.Tag = (CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488)) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(_lookUpEdit1, CStr(_lookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
             StatusLookUp.Tag = (CallerVerifier.GetString2(-1143416348) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488)) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
             GridHelper.BindLookUpFromFile(StatusLookUp, CStr(StatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
@@ -143,7 +143,7 @@ Partial Public NotInheritable Class SettingsForm2
             GridHelper.BindLookUpFromFile(GetFirstLookUpEdit, CStr(GetFirstLookUpEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
 
-            ExtraLookUpEdit.Tag = CallerVerifier.GetString2(-1144288351) & _
+            lookUpEdit24.Tag = CallerVerifier.GetString2(-1144288351) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142062113)) & _
                 CallerVerifier.GetString2(-1142274882) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142062376)) & _
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class SettingsForm2
                 CallerVerifier.GetString2(-1144288223) & _
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142274989)) & _
                 CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(ExtraLookUpEdit, CStr(ExtraLookUpEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(lookUpEdit24, CStr(lookUpEdit24.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
             GetLookUpEdit78.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
             GridHelper.BindLookUpFromFile(GetLookUpEdit78, CStr(GetLookUpEdit78.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
@@ -168,8 +168,8 @@ Partial Public NotInheritable Class SettingsForm2
 
             ' These are the same two values as above, applied to a second pair of labels. Empty
             ' values again keep the designer text.
-            If _pendingLookupValue.Length > 0 Then GetLabelControl79.Text = _pendingLookupValue
-            If _lastSearchText.Length > 0 Then GetLabelControl81.Text = _lastSearchText
+            If _pendingLookupValue.Length > 0 Then labelControl128.Text = _pendingLookupValue
+            If _lastSearchText.Length > 0 Then labelControl129.Text = _lastSearchText
 
             RefreshPrimaryList(String.Empty)
             RefreshSecondaryList(String.Empty)
@@ -228,14 +228,14 @@ Partial Public NotInheritable Class SettingsForm2
             GetLookUp1.Tag = sharedTag
             GridHelper.BindLookUpFromFile(GetLookUp1, CStr(GetLookUp1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), String.Empty, False, 12)
 
-            ModeLookUpEdit.Tag = CallerVerifier.GetString2(-1144310755) &
+            lookUpEdit25.Tag = CallerVerifier.GetString2(-1144310755) &
                 TranslationModule.Translate(CallerVerifier.GetString2(-1144941358)) &
                 CallerVerifier.GetString2(-1142274603) &
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142274744)) &
                 CallerVerifier.GetString2(-1144310401) &
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142274729)) &
                  CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(ModeLookUpEdit, CStr(ModeLookUpEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144944474), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(lookUpEdit25, CStr(lookUpEdit25.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144944474), String.Empty, False, 12)
 
             Lookup1.Tag = CallerVerifier.GetString2(-1142274754) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144863159), String.Empty, False) & CallerVerifier.GetString2(-1144254220)
             GridHelper.BindLookUpFromFile(Lookup1, CStr(Lookup1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, False, 12)
@@ -271,14 +271,14 @@ Partial Public NotInheritable Class SettingsForm2
                 CallerVerifier.GetString2(-1144909988)
             GridHelper.BindLookUpFromFile(GetLookUp2, CStr(GetLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            TypeLookUpEdit.Tag = CallerVerifier.GetString2(-1144310755) &
+            lookUpEdit26.Tag = CallerVerifier.GetString2(-1144310755) &
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142273931)) &
                 CallerVerifier.GetString2(-1142274006) &
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142273585)) &
                 CallerVerifier.GetString2(-1144310401) &
                 TranslationModule.Translate(CallerVerifier.GetString2(-1142273618)) &
                  CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(TypeLookUpEdit, CStr(TypeLookUpEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142273651), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(lookUpEdit26, CStr(lookUpEdit26.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142273651), String.Empty, False, 12)
 
 
             ' Runs only after every list has been bound, so whatever it loads goes into controls

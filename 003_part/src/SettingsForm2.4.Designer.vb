@@ -14,7 +14,7 @@ Partial Class SettingsForm2
     Friend WithEvents _textEdit22 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl30 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label35 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetFifthLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _barButtonItem4 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents txtAliasDisplay As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl31 As DevExpress.XtraEditors.LabelControl
@@ -70,15 +70,15 @@ Partial Class SettingsForm2
     Friend WithEvents _labelControl50 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents gcAliasUnit As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label40 As System.Windows.Forms.Label
-    Friend WithEvents lkeUnitIvt As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSixthLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents lblUom As System.Windows.Forms.Label
-    Friend WithEvents lkeUom As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents lblItmGrpCode As System.Windows.Forms.Label
-    Friend WithEvents lkeCategoryItmAlias As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Lookup1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents lblItmCategory As System.Windows.Forms.Label
-    Friend WithEvents lkeItmCategory As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents lblItmType As System.Windows.Forms.Label
-    Friend WithEvents lkeItmType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _simpleButton7 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents txtSkuAlias As DevExpress.XtraEditors.TextEdit
     Friend WithEvents lblSkuAlias As DevExpress.XtraEditors.LabelControl

@@ -82,7 +82,7 @@ Partial Public NotInheritable Class SettingsForm2
                     ' Nothing, and that exception ends up in the empty Catch below. Fields read
                     ' with CStr behave differently, because CStr returns Nothing for a Nothing
                     ' value instead of throwing.
-                    Writer.WriteString(OptionTextEdit1.EditValue.ToString())
+                    Writer.WriteString(textEdit103.EditValue.ToString())
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059529))
-                    Writer.WriteString(GetTwentyFirstTextEdit.EditValue.ToString())
+                    Writer.WriteString(textEdit124.EditValue.ToString())
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059581))
-                    Writer.WriteString(OptionTextEdit2.EditValue.ToString())
+                    Writer.WriteString(txtPriceNPP.EditValue.ToString())
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class SettingsForm2
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144344265))
                     ' CStr of a Boolean always gives "True" or "False", whatever the current
                     ' culture, so check box elements hold only one of those two words.
-                    Writer.WriteString(CStr(GetSecondCheckEdit.Checked))
+                    Writer.WriteString(CStr(chkHideOnWebsite.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069882))
-                    Writer.WriteString(CStr(OptionCheckEdit1.Checked))
+                    Writer.WriteString(CStr(_checkEdit2.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057512))
-                    Writer.WriteString(CStr(GetTextEdit6.EditValue))
+                    Writer.WriteString(CStr(textEdit135.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057575))
-                    Writer.WriteString(CStr(GetTextEdit12.EditValue))
+                    Writer.WriteString(CStr(textEdit136.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -353,7 +353,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057547))
-                    Writer.WriteString(CStr(OptionTextEdit3.EditValue))
+                    Writer.WriteString(CStr(TE_RenkListesi_RenkNoKodu.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057556))
-                    Writer.WriteString(CStr(GetTextEdit8.EditValue))
+                    Writer.WriteString(CStr(textEdit137.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -369,7 +369,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057618))
-                    Writer.WriteString(CStr(OptionTextEdit4.EditValue))
+                    Writer.WriteString(CStr(textEdit89.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -473,7 +473,7 @@ Partial Public NotInheritable Class SettingsForm2
                     ' lowercase hex with no prefix, even when it matches a named colour. For
                     ' example, alpha 255, red 255, green 0, blue 0 gives "ffff0000", and alpha
                     ' 255, red 18, green 52, blue 86 gives "ff123456".
-                    Writer.WriteString(GetColorEdit52.Color.Name)
+                    Writer.WriteString(textEdit138.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -481,7 +481,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056917))
-                    Writer.WriteString(OptionColorEdit1.Color.Name)
+                    Writer.WriteString(TE_RenkListesi_ListedeGorunecekRenk.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -489,7 +489,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056898))
-                    Writer.WriteString(GetColorEdit54.Color.Name)
+                    Writer.WriteString(textEdit139.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -497,7 +497,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056960))
-                    Writer.WriteString(CStr(GetCheckEdit44.Checked))
+                    Writer.WriteString(CStr(checkEdit23.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -505,7 +505,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057653))
-                    Writer.WriteString(CStr(GetTextEdit18.EditValue))
+                    Writer.WriteString(CStr(textEdit140.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -513,7 +513,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057647))
-                    Writer.WriteString(CStr(GetTextEdit16.EditValue))
+                    Writer.WriteString(CStr(textEdit141.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -521,7 +521,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057154))
-                    Writer.WriteString(CStr(GetSpinEdit142.EditValue))
+                    Writer.WriteString(CStr(spinEdit33.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -529,7 +529,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056944))
-                    Writer.WriteString(GetColorEdit58.Color.Name)
+                    Writer.WriteString(textEdit142.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -537,7 +537,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056968))
-                    Writer.WriteString(GetColorEdit62.Color.Name)
+                    Writer.WriteString(textEdit143.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -545,7 +545,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057024))
-                    Writer.WriteString(GetColorEdit60.Color.Name)
+                    Writer.WriteString(textEdit144.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057041))
-                    Writer.WriteString(CStr(GetCheckEdit45.Checked))
+                    Writer.WriteString(CStr(checkEdit24.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -561,7 +561,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057191))
-                    Writer.WriteString(CStr(GetTextEdit25.EditValue))
+                    Writer.WriteString(CStr(textEdit145.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -569,7 +569,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057239))
-                    Writer.WriteString(CStr(OptionTextEdit5.EditValue))
+                    Writer.WriteString(CStr(textEdit91.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -577,7 +577,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057224))
-                    Writer.WriteString(CStr(GetSpinEdit21.EditValue))
+                    Writer.WriteString(CStr(spinEdit34.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -585,7 +585,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057028))
-                    Writer.WriteString(GetColorEdit46.Color.Name)
+                    Writer.WriteString(textEdit146.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -593,7 +593,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057087))
-                    Writer.WriteString(OptionColorEdit2.Color.Name)
+                    Writer.WriteString(textEdit92.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -601,7 +601,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057066))
-                    Writer.WriteString(GetColorEdit48.Color.Name)
+                    Writer.WriteString(textEdit147.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -609,7 +609,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057094))
-                    Writer.WriteString(CStr(GetCheckEdit43.Checked))
+                    Writer.WriteString(CStr(checkEdit25.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -617,7 +617,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057280))
-                    Writer.WriteString(CStr(GetTextEdit33.EditValue))
+                    Writer.WriteString(CStr(textEdit148.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -625,7 +625,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057264))
-                    Writer.WriteString(CStr(OptionTextEdit6.EditValue))
+                    Writer.WriteString(CStr(textEdit93.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -633,7 +633,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057305))
-                    Writer.WriteString(CStr(GetSpinEdit292.EditValue))
+                    Writer.WriteString(CStr(spinEdit35.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -641,7 +641,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057320))
-                    Writer.WriteString(GetColorEdit41.Color.Name)
+                    Writer.WriteString(textEdit149.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -649,7 +649,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057292))
-                    Writer.WriteString(GetColorEdit36.Color.Name)
+                    Writer.WriteString(textEdit150.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -657,7 +657,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057364))
-                    Writer.WriteString(GetColorEdit38.Color.Name)
+                    Writer.WriteString(textEdit151.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -665,7 +665,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057353))
-                    Writer.WriteString(CStr(GetCheckEdit402.Checked))
+                    Writer.WriteString(CStr(checkEdit26.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -673,7 +673,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057100))
-                    Writer.WriteString(CStr(GetFirstTextEdit.EditValue))
+                    Writer.WriteString(CStr(textEdit152.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -689,7 +689,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057826))
-                    Writer.WriteString(CStr(OptionTextEdit7.EditValue))
+                    Writer.WriteString(CStr(textEdit94.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -705,7 +705,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143057121))
-                    Writer.WriteString(GetColorEdit65.Color.Name)
+                    Writer.WriteString(textEdit153.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -713,7 +713,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056672))
-                    Writer.WriteString(GetColorEdit69.Color.Name)
+                    Writer.WriteString(textEdit154.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -721,7 +721,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056695))
-                    Writer.WriteString(OptionColorEdit3.Color.Name)
+                    Writer.WriteString(textEdit95.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -729,7 +729,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056687))
-                    Writer.WriteString(CStr(GetCheckEdit64.Checked))
+                    Writer.WriteString(CStr(checkEdit27.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -737,7 +737,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261475))
-                    Writer.WriteString(CStr(GetTextEdit76.EditValue))
+                    Writer.WriteString(CStr(textEdit155.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -745,7 +745,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261531))
-                    Writer.WriteString(CStr(GetTextEdit74.EditValue))
+                    Writer.WriteString(CStr(textEdit156.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -753,7 +753,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261556))
-                    Writer.WriteString(CStr(GetSpinEdit81.EditValue))
+                    Writer.WriteString(CStr(spinEdit36.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -761,7 +761,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261571))
-                    Writer.WriteString(GetColorEdit78.Color.Name)
+                    Writer.WriteString(textEdit157.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -769,7 +769,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261547))
-                    Writer.WriteString(CStr(OptionTextEdit8.EditValue))
+                    Writer.WriteString(CStr(textEdit96.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -777,7 +777,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144261627))
-                    Writer.WriteString(CStr(GetCheckEdit80.Checked))
+                    Writer.WriteString(CStr(checkEdit28.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -785,7 +785,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054532))
-                    Writer.WriteString(CStr(OptionTextEdit9.EditValue))
+                    Writer.WriteString(CStr(textEdit97.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -793,7 +793,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054585))
-                    Writer.WriteString(CStr(OptionTextEdit10.EditValue))
+                    Writer.WriteString(CStr(textEdit98.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -801,7 +801,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070487))
-                    Writer.WriteString(CStr(OptionSpinEdit1.EditValue))
+                    Writer.WriteString(CStr(spinEdit51.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -809,7 +809,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070479))
-                    Writer.WriteString(OptionColorEdit4.Color.Name)
+                    Writer.WriteString(textEdit99.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -817,7 +817,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070504))
-                    Writer.WriteString(OptionColorEdit5.Color.Name)
+                    Writer.WriteString(textEdit100.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -825,7 +825,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070553))
-                    Writer.WriteString(OptionColorEdit6.Color.Name)
+                    Writer.WriteString(textEdit101.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -833,7 +833,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070579))
-                    Writer.WriteString(CStr(OptionCheckEdit2.Checked))
+                    Writer.WriteString(CStr(_checkEdit10.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -841,7 +841,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056893))
-                    Writer.WriteString(CStr(OptionTextEdit11.EditValue))
+                    Writer.WriteString(CStr(textEdit102.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -849,7 +849,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056877))
-                    Writer.WriteString(CStr(GetFifthTextEdit.EditValue))
+                    Writer.WriteString(CStr(PathTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -857,7 +857,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056403))
-                    Writer.WriteString(CStr(GetFourthTextEdit.EditValue))
+                    Writer.WriteString(CStr(ExportTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -865,7 +865,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056397))
-                    Writer.WriteString(CStr(GetThirdTextEdit.EditValue))
+                    Writer.WriteString(CStr(ExtraTextEdit.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -873,7 +873,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056446))
-                    Writer.WriteString(CStr(GetSecondTextEdit.EditValue))
+                    Writer.WriteString(CStr(ExtraTextEdit2.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -881,7 +881,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056431))
-                    Writer.WriteString(CStr(GetTwelfthTextEdit.EditValue))
+                    Writer.WriteString(CStr(ExtraTextEdit3.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -889,7 +889,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056475))
-                    Writer.WriteString(CStr(GetEleventhTextEdit.EditValue))
+                    Writer.WriteString(CStr(_textEdit22.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -897,7 +897,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056498))
-                    Writer.WriteString(CStr(OptionTextEdit12.EditValue))
+                    Writer.WriteString(CStr(textEdit104.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -905,7 +905,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056486))
-                    Writer.WriteString(CStr(OptionTextEdit13.EditValue))
+                    Writer.WriteString(CStr(textEdit105.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -913,7 +913,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056534))
-                    Writer.WriteString(CStr(GetEighthTextEdit.EditValue))
+                    Writer.WriteString(CStr(txtAliasDisplay.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -921,7 +921,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056517))
-                    Writer.WriteString(CStr(OptionTextEdit14.EditValue))
+                    Writer.WriteString(CStr(NameInputTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -929,7 +929,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056565))
-                    Writer.WriteString(CStr(OptionTextEdit15.EditValue))
+                    Writer.WriteString(CStr(CaptionTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -937,7 +937,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056572))
-                    Writer.WriteString(CStr(OptionTextEdit16.EditValue))
+                    Writer.WriteString(CStr(DescriptionTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -945,7 +945,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055352))
-                    Writer.WriteString(CStr(OptionTextEdit17.EditValue))
+                    Writer.WriteString(CStr(ProxyTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -953,7 +953,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056593))
-                    Writer.WriteString(CStr(OptionTextEdit18.EditValue))
+                    Writer.WriteString(CStr(_textEdit1.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -961,7 +961,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056587))
-                    Writer.WriteString(CStr(GetFourteenthTextEdit.EditValue))
+                    Writer.WriteString(CStr(txtAliasItmcode.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -969,7 +969,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056635))
-                    Writer.WriteString(CStr(GetThirteenthTextEdit.EditValue))
+                    Writer.WriteString(CStr(txtPriceSaleMin.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -977,7 +977,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070042))
-                    Writer.WriteString(CStr(OptionTextEdit19.EditValue))
+                    Writer.WriteString(CStr(_textEdit2.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -985,7 +985,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070032))
-                    Writer.WriteString(CStr(OptionTextEdit20.EditValue))
+                    Writer.WriteString(CStr(_textEdit3.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -993,7 +993,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069834))
-                    Writer.WriteString(CStr(OptionTextEdit21.EditValue))
+                    Writer.WriteString(CStr(_textEdit4.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1001,7 +1001,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144517526))
-                    Writer.WriteString(CStr(GetCheckEdit41.Checked))
+                    Writer.WriteString(CStr(checkEdit43.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1009,7 +1009,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067718))
-                    Writer.WriteString(CStr(OptionTextEdit22.EditValue))
+                    Writer.WriteString(CStr(_textEdit32.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1017,7 +1017,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067724))
-                    Writer.WriteString(CStr(OptionTextEdit23.EditValue))
+                    Writer.WriteString(CStr(txtPriceAgency.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1049,7 +1049,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069542))
-                    Writer.WriteString(CStr(GetSpinEdit14.EditValue))
+                    Writer.WriteString(CStr(spinEdit56.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1057,7 +1057,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069590))
-                    Writer.WriteString(CStr(GetSpinEdit13.EditValue))
+                    Writer.WriteString(CStr(spinEdit57.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1065,7 +1065,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069569))
-                    Writer.WriteString(CStr(GetSpinEdit12.EditValue))
+                    Writer.WriteString(CStr(spinEdit58.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1073,7 +1073,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069629))
-                    Writer.WriteString(CStr(OptionSpinEdit2.EditValue))
+                    Writer.WriteString(CStr(spnPercentDisCountCT.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1081,7 +1081,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069609))
-                    Writer.WriteString(CStr(OptionSpinEdit3.EditValue))
+                    Writer.WriteString(CStr(SE_BarkodTamamenYapistirIsareti.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1089,7 +1089,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069659))
-                    Writer.WriteString(CStr(GetSpinEdit09.EditValue))
+                    Writer.WriteString(CStr(spinEdit59.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1097,7 +1097,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069685))
-                    Writer.WriteString(CStr(GetSpinEdit08.EditValue))
+                    Writer.WriteString(CStr(spinEdit60.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1105,7 +1105,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069672))
-                    Writer.WriteString(CStr(GetSpinEdit07.EditValue))
+                    Writer.WriteString(CStr(spinEdit61.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1113,7 +1113,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069202))
-                    Writer.WriteString(CStr(GetSpinEdit06.EditValue))
+                    Writer.WriteString(CStr(spinEdit62.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1121,7 +1121,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069188))
-                    Writer.WriteString(CStr(GetSpinEdit05.EditValue))
+                    Writer.WriteString(CStr(spinEdit63.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1129,7 +1129,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069245))
-                    Writer.WriteString(CStr(GetSpinEdit04.EditValue))
+                    Writer.WriteString(CStr(spinEdit64.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1137,7 +1137,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069231))
-                    Writer.WriteString(CStr(GetSpinEdit03.EditValue))
+                    Writer.WriteString(CStr(spinEdit65.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1145,7 +1145,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069280))
-                    Writer.WriteString(CStr(GetSpinEdit02.EditValue))
+                    Writer.WriteString(CStr(spinEdit66.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1153,7 +1153,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069259))
-                    Writer.WriteString(CStr(OptionSpinEdit4.EditValue))
+                    Writer.WriteString(CStr(spinEdit37.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1161,7 +1161,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069286))
-                    Writer.WriteString(CStr(GetSpin11.EditValue))
+                    Writer.WriteString(CStr(spinEdit67.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1169,7 +1169,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069330))
-                    Writer.WriteString(CStr(GetSpin10.EditValue))
+                    Writer.WriteString(CStr(spinEdit68.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1177,7 +1177,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069316))
-                    Writer.WriteString(CStr(GetSpinEdit16.EditValue))
+                    Writer.WriteString(CStr(spinEdit69.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1185,7 +1185,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069376))
-                    Writer.WriteString(CStr(GetSpin9.EditValue))
+                    Writer.WriteString(CStr(spinEdit70.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1193,7 +1193,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067925))
-                    Writer.WriteString(CStr(GetSpin8.EditValue))
+                    Writer.WriteString(CStr(spinEdit71.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1201,7 +1201,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067906))
-                    Writer.WriteString(CStr(GetSpin7.EditValue))
+                    Writer.WriteString(CStr(spinEdit72.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1209,7 +1209,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068085))
-                    Writer.WriteString(CStr(GetSpin6.EditValue))
+                    Writer.WriteString(CStr(spinEdit73.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1217,7 +1217,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068067))
-                    Writer.WriteString(CStr(OptionSpinEdit5.EditValue))
+                    Writer.WriteString(CStr(spinEdit38.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1225,7 +1225,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069380))
-                    Writer.WriteString(CStr(GetSpin4.EditValue))
+                    Writer.WriteString(CStr(spinEdit74.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1233,7 +1233,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069355))
-                    Writer.WriteString(CStr(GetSpin3.EditValue))
+                    Writer.WriteString(CStr(spinEdit75.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1249,7 +1249,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068931))
-                    Writer.WriteString(CStr(GetSpinEdit32.EditValue))
+                    Writer.WriteString(CStr(spinEdit76.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1257,7 +1257,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068989))
-                    Writer.WriteString(CStr(GetSpinEdit31.EditValue))
+                    Writer.WriteString(CStr(spinEdit77.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1265,7 +1265,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068970))
-                    Writer.WriteString(CStr(GetSpinEdit30.EditValue))
+                    Writer.WriteString(CStr(spinEdit5.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1273,7 +1273,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068993))
-                    Writer.WriteString(CStr(GetSpinEdit29.EditValue))
+                    Writer.WriteString(CStr(spinEdit6.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1281,7 +1281,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069044))
-                    Writer.WriteString(CStr(GetSpinEdit28.EditValue))
+                    Writer.WriteString(CStr(spinEdit7.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1289,7 +1289,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069040))
-                    Writer.WriteString(CStr(GetSpinEdit27.EditValue))
+                    Writer.WriteString(CStr(_spinEdit9.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1297,7 +1297,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069084))
-                    Writer.WriteString(CStr(GetSpinEdit26.EditValue))
+                    Writer.WriteString(CStr(spinEdit11.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1305,7 +1305,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069068))
-                    Writer.WriteString(CStr(GetSpinEdit25.EditValue))
+                    Writer.WriteString(CStr(spinEdit12.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1313,7 +1313,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069094))
-                    Writer.WriteString(CStr(GetSpinEdit24.EditValue))
+                    Writer.WriteString(CStr(spinEdit13.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1321,7 +1321,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069144))
-                    Writer.WriteString(CStr(OptionSpinEdit6.EditValue))
+                    Writer.WriteString(CStr(spinEdit39.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1329,7 +1329,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069123))
-                    Writer.WriteString(CStr(GetSpinEdit22.EditValue))
+                    Writer.WriteString(CStr(spinEdit14.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1337,7 +1337,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069181))
-                    Writer.WriteString(CStr(OptionSpinEdit7.EditValue))
+                    Writer.WriteString(CStr(spinEdit40.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1345,7 +1345,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069168))
-                    Writer.WriteString(CStr(GetSpinEdit20.EditValue))
+                    Writer.WriteString(CStr(spinEdit15.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1353,7 +1353,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068698))
-                    Writer.WriteString(CStr(GetSpinEdit19.EditValue))
+                    Writer.WriteString(CStr(spinEdit16.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1361,7 +1361,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068722))
-                    Writer.WriteString(CStr(OptionSpinEdit8.EditValue))
+                    Writer.WriteString(CStr(spinEdit41.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1369,7 +1369,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068713))
-                    Writer.WriteString(CStr(GetSpinEdit17.EditValue))
+                    Writer.WriteString(CStr(spinEdit17.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1377,7 +1377,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068558))
-                    Writer.WriteString(CStr(OptionSpinEdit9.EditValue))
+                    Writer.WriteString(CStr(spinEdit42.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1385,7 +1385,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1142061376))
-                    Writer.WriteString(CStr(GetSpinEdit67.EditValue))
+                    Writer.WriteString(CStr(spinEdit18.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1393,7 +1393,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068751))
-                    Writer.WriteString(CStr(GetSpin2.EditValue))
+                    Writer.WriteString(CStr(spinEdit19.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1433,7 +1433,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056176))
-                    Writer.WriteString(CStr(GetNineteenthTextEdit.EditValue))
+                    Writer.WriteString(CStr(textEdit125.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1441,7 +1441,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056219))
-                    Writer.WriteString(CStr(GetEighteenthTextEdit.EditValue))
+                    Writer.WriteString(CStr(textEdit126.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1449,7 +1449,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056247))
-                    Writer.WriteString(CStr(GetFirstSpinEdit.EditValue))
+                    Writer.WriteString(CStr(PriceSpinEdit.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1457,7 +1457,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056237))
-                    Writer.WriteString(GetFirstColorEdit.Color.Name)
+                    Writer.WriteString(textEdit127.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1465,7 +1465,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056284))
-                    Writer.WriteString(OptionColorEdit7.Color.Name)
+                    Writer.WriteString(txtPriceHotNPP.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1473,7 +1473,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056307))
-                    Writer.WriteString(GetSecondColorEdit.Color.Name)
+                    Writer.WriteString(textEdit128.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1481,7 +1481,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056299))
-                    Writer.WriteString(CStr(GetFirstCheckEdit.Checked))
+                    Writer.WriteString(CStr(checkEdit44.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1537,7 +1537,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143056325))
-                    Writer.WriteString(GetTwentySecondTextEdit.Text)
+                    Writer.WriteString(textEdit129.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1545,7 +1545,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054488))
-                    Writer.WriteString(OptionTextBox1.Text)
+                    Writer.WriteString(txtPriceLevel1.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1561,7 +1561,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055895))
-                    Writer.WriteString(GetTwentyThirdTextEdit.Text)
+                    Writer.WriteString(textEdit130.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1649,7 +1649,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070209))
-                    Writer.WriteString(OptionTextBox2.Text)
+                    Writer.WriteString(txtPriceLevel2.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1657,7 +1657,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069843))
-                    Writer.WriteString(OptionTextBox3.Text)
+                    Writer.WriteString(txtPriceLevel3.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1705,7 +1705,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055541))
-                    Writer.WriteString(OptionTextBox4.Text)
+                    Writer.WriteString(lblPriceCTCurrency.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1825,7 +1825,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068584))
-                    Writer.WriteString(GetTextEdit45.Text)
+                    Writer.WriteString(textEdit131.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1849,7 +1849,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055456))
-                    Writer.WriteString(OptionTextBox5.Text)
+                    Writer.WriteString(_textEdit40.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1857,7 +1857,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055474))
-                    Writer.WriteString(OptionTextBox6.Text)
+                    Writer.WriteString(txtPriceFinal.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1865,7 +1865,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054456))
-                    Writer.WriteString(OptionTextBox7.Text)
+                    Writer.WriteString(_textEdit42.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1873,7 +1873,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054512))
-                    Writer.WriteString(OptionTextBox8.Text)
+                    Writer.WriteString(txtSkuAlias.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1889,7 +1889,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068122))
-                    Writer.WriteString(GetTextEdit70.Text)
+                    Writer.WriteString(textEdit132.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1897,7 +1897,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068148))
-                    Writer.WriteString(OptionTextBox9.Text)
+                    Writer.WriteString(txtBarcodeAlias.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1929,7 +1929,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055223))
-                    Writer.WriteString(OptionTextBox10.Text)
+                    Writer.WriteString(onglet_dash_txt.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1937,7 +1937,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010648))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit5, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit2, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1945,7 +1945,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010620))
-                    Writer.WriteString(CStr(OptionTextEdit24.EditValue))
+                    Writer.WriteString(CStr(onglet_dashtxt4.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1953,7 +1953,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010628))
-                    Writer.WriteString(CStr(OptionCheckEdit3.Checked))
+                    Writer.WriteString(CStr(checkEdit29.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1969,7 +1969,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055242))
-                    Writer.WriteString(CStr(OptionCheckEdit4.Checked))
+                    Writer.WriteString(CStr(checkEdit30.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1977,7 +1977,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055269))
-                    Writer.WriteString(OptionColorEdit8.Color.Name)
+                    Writer.WriteString(onglet_dashtxt2.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1985,7 +1985,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055326))
-                    Writer.WriteString(OptionColorEdit9.Color.Name)
+                    Writer.WriteString(onglet_dash_lab.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -1993,7 +1993,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143055338))
-                    Writer.WriteString(OptionTextBox11.Text)
+                    Writer.WriteString(textEdit49.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2001,7 +2001,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054427))
-                    Writer.WriteString(OptionTextBox12.Text)
+                    Writer.WriteString(textEdit50.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2009,7 +2009,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143054514))
-                    Writer.WriteString(CStr(OptionCheckEdit5.Checked))
+                    Writer.WriteString(CStr(checkEdit31.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2017,7 +2017,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068278))
-                    Writer.WriteString(CStr(GetCheckEdit57.Checked))
+                    Writer.WriteString(CStr(checkEdit45.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2025,7 +2025,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070644))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit6, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit3, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2033,7 +2033,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070575))
-                    Writer.WriteString(CStr(OptionCheckEdit6.Checked))
+                    Writer.WriteString(CStr(checkEdit32.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2041,7 +2041,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068256))
-                    Writer.WriteString(CStr(GetCheckEdit56.Checked))
+                    Writer.WriteString(CStr(checkEdit46.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2049,7 +2049,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070599))
-                    Writer.WriteString(CStr(OptionCheckEdit7.Checked))
+                    Writer.WriteString(CStr(checkEdit33.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2057,7 +2057,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070671))
-                    Writer.WriteString(CStr(OptionTextEdit25.EditValue))
+                    Writer.WriteString(CStr(textEdit51.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2065,7 +2065,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070716))
-                    Writer.WriteString(CStr(OptionTextEdit26.EditValue))
+                    Writer.WriteString(CStr(textEdit52.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2073,7 +2073,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068616))
-                    Writer.WriteString(CStr(GetTextEdit48.EditValue))
+                    Writer.WriteString(CStr(textEdit133.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2081,7 +2081,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068657))
-                    Writer.WriteString(CStr(GetTextEdit46.EditValue))
+                    Writer.WriteString(CStr(textEdit134.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2089,7 +2089,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070226))
-                    Writer.WriteString(OptionTextBox13.Text)
+                    Writer.WriteString(textEdit53.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2097,7 +2097,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068185))
-                    Writer.WriteString(CStr(GetSpinEdit54.EditValue))
+                    Writer.WriteString(CStr(spinEdit20.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2105,7 +2105,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068222))
-                    Writer.WriteString(CStr(OptionSpinEdit10.EditValue))
+                    Writer.WriteString(CStr(spinEdit43.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2129,7 +2129,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070286))
-                    Writer.WriteString(CStr(OptionTextEdit27.EditValue))
+                    Writer.WriteString(CStr(textEdit54.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2137,7 +2137,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070311))
-                    Writer.WriteString(CStr(OptionTextEdit28.EditValue))
+                    Writer.WriteString(CStr(textEdit55.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2145,7 +2145,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070361))
-                    Writer.WriteString(CStr(OptionSpinEdit11.EditValue))
+                    Writer.WriteString(CStr(spinEdit44.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2153,7 +2153,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070397))
-                    Writer.WriteString(OptionColorEdit10.Color.Name)
+                    Writer.WriteString(textEdit56.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2161,7 +2161,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070380))
-                    Writer.WriteString(OptionColorEdit11.Color.Name)
+                    Writer.WriteString(textEdit57.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2169,7 +2169,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070403))
-                    Writer.WriteString(OptionColorEdit12.Color.Name)
+                    Writer.WriteString(textEdit58.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2177,7 +2177,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070459))
-                    Writer.WriteString(CStr(OptionCheckEdit8.Checked))
+                    Writer.WriteString(CStr(checkEdit34.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2185,7 +2185,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069956))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit7, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit4, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2193,7 +2193,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069973))
-                    Writer.WriteString(OptionTextBox14.Text)
+                    Writer.WriteString(textEdit59.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2201,7 +2201,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070260))
-                    Writer.WriteString(CStr(OptionCheckEdit9.Checked))
+                    Writer.WriteString(CStr(checkEdit35.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2209,7 +2209,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070249))
-                    Writer.WriteString(CStr(OptionCheckEdit10.Checked))
+                    Writer.WriteString(CStr(checkEdit36.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2217,7 +2217,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069776))
-                    Writer.WriteString(OptionTextEdit29.EditValue.ToString())
+                    Writer.WriteString(textEdit60.EditValue.ToString())
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2225,7 +2225,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069797))
-                    Writer.WriteString(OptionTextEdit30.EditValue.ToString())
+                    Writer.WriteString(textEdit61.EditValue.ToString())
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2233,7 +2233,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069991))
-                    Writer.WriteString(CStr(OptionCheckEdit11.Checked))
+                    Writer.WriteString(CStr(checkEdit37.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2241,7 +2241,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070108))
-                    Writer.WriteString(CStr(OptionTextEdit31.EditValue))
+                    Writer.WriteString(CStr(textEdit62.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2249,7 +2249,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070131))
-                    Writer.WriteString(CStr(OptionTextEdit32.EditValue))
+                    Writer.WriteString(CStr(textEdit63.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2257,7 +2257,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070123))
-                    Writer.WriteString(CStr(OptionSpinEdit12.EditValue))
+                    Writer.WriteString(CStr(spinEdit45.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2265,7 +2265,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070157))
-                    Writer.WriteString(OptionColorEdit13.Color.Name)
+                    Writer.WriteString(textEdit64.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2273,7 +2273,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143070202))
-                    Writer.WriteString(OptionColorEdit14.Color.Name)
+                    Writer.WriteString(textEdit65.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2281,7 +2281,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069719))
-                    Writer.WriteString(OptionColorEdit15.Color.Name)
+                    Writer.WriteString(textEdit66.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2289,7 +2289,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069709))
-                    Writer.WriteString(CStr(OptionCheckEdit12.Checked))
+                    Writer.WriteString(CStr(_checkEdit1.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2297,7 +2297,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069783))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit8, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit6, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2305,7 +2305,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069757))
-                    Writer.WriteString(OptionTextBox15.Text)
+                    Writer.WriteString(textEdit67.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2313,7 +2313,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066260))
-                    Writer.WriteString(OptionTextBox16.Text)
+                    Writer.WriteString(_textEdit68.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2321,7 +2321,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069910))
-                    Writer.WriteString(CStr(OptionTextEdit33.EditValue))
+                    Writer.WriteString(CStr(_textEdit69.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2329,7 +2329,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069889))
-                    Writer.WriteString(CStr(OptionTextEdit34.EditValue))
+                    Writer.WriteString(CStr(_textEdit70.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2337,7 +2337,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069949))
-                    Writer.WriteString(CStr(OptionSpinEdit13.EditValue))
+                    Writer.WriteString(CStr(spinEdit46.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2345,7 +2345,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069931))
-                    Writer.WriteString(OptionColorEdit16.Color.Name)
+                    Writer.WriteString(_textEdit71.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2353,7 +2353,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069442))
-                    Writer.WriteString(OptionColorEdit17.Color.Name)
+                    Writer.WriteString(_textEdit72.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2361,7 +2361,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069497))
-                    Writer.WriteString(OptionColorEdit18.Color.Name)
+                    Writer.WriteString(_textEdit73.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2369,7 +2369,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069521))
-                    Writer.WriteString(CStr(OptionCheckEdit13.Checked))
+                    Writer.WriteString(CStr(_checkEdit3.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2377,7 +2377,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069507))
-                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(OptionLookUpEdit9, False))
+                    Writer.WriteString(AppHelper.GetLookUpValueOrNull(_lookUpEdit7, False))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2385,7 +2385,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068401))
-                    Writer.WriteString(CStr(GetCheckEdit66.Checked))
+                    Writer.WriteString(CStr(_checkEdit11.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2393,7 +2393,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068904))
-                    Writer.WriteString(CStr(OptionCheckEdit14.Checked))
+                    Writer.WriteString(CStr(_checkEdit9.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2401,7 +2401,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068445))
-                    Writer.WriteString(CStr(GetCheckEdit35.Checked))
+                    Writer.WriteString(CStr(_checkEdit12.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2409,7 +2409,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068427))
-                    Writer.WriteString(CStr(GetCheckEdit33.Checked))
+                    Writer.WriteString(CStr(_checkEdit13.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2417,7 +2417,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068449))
-                    Writer.WriteString(CStr(GetCheckEdit34.Checked))
+                    Writer.WriteString(CStr(_checkEdit14.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2425,7 +2425,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068509))
-                    Writer.WriteString(CStr(GetCheckEdit40.Checked))
+                    Writer.WriteString(CStr(_checkEdit15.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2433,7 +2433,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068489))
-                    Writer.WriteString(CStr(GetCheckEdit39.Checked))
+                    Writer.WriteString(CStr(_checkEdit16.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2441,7 +2441,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068518))
-                    Writer.WriteString(CStr(GetCheckEdit38.Checked))
+                    Writer.WriteString(CStr(_checkEdit17.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2449,7 +2449,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068562))
-                    Writer.WriteString(CStr(GetCheckEdit37.Checked))
+                    Writer.WriteString(CStr(checkEdit20.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2457,7 +2457,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068259))
-                    Writer.WriteString(CStr(GetSpinEdit61.EditValue))
+                    Writer.WriteString(CStr(spinEdit21.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2465,7 +2465,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068318))
-                    Writer.WriteString(CStr(OptionSpinEdit14.EditValue))
+                    Writer.WriteString(CStr(spinEdit47.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2473,7 +2473,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068341))
-                    Writer.WriteString(CStr(GetSpin12.EditValue))
+                    Writer.WriteString(CStr(spinEdit22.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2481,7 +2481,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068333))
-                    Writer.WriteString(CStr(GetSpin13.EditValue))
+                    Writer.WriteString(CStr(spinEdit23.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2489,7 +2489,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143068359))
-                    Writer.WriteString(OptionTextBox17.Text)
+                    Writer.WriteString(_textEdit74.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2497,7 +2497,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143058869))
-                    Writer.WriteString(CStr(GetCheckEdit65.Checked))
+                    Writer.WriteString(CStr(checkEdit21.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2505,7 +2505,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067977))
-                    Writer.WriteString(CStr(GetSpinEdit71.EditValue))
+                    Writer.WriteString(CStr(spinEdit24.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2513,7 +2513,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144302082))
-                    Writer.WriteString(CStr(OptionTextEdit35.EditValue))
+                    Writer.WriteString(CStr(_textEdit75.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2521,7 +2521,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144302130))
-                    Writer.WriteString(CStr(OptionTextEdit36.EditValue))
+                    Writer.WriteString(CStr(_textEdit76.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2553,7 +2553,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144302182))
-                    Writer.WriteString(OptionColorEdit19.Color.Name)
+                    Writer.WriteString(_textEdit77.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2585,7 +2585,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144302249))
-                    Writer.WriteString(CStr(OptionSpinEdit15.EditValue))
+                    Writer.WriteString(CStr(spinEdit48.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2761,7 +2761,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067403))
-                    Writer.WriteString(OptionColorEdit20.Color.Name)
+                    Writer.WriteString(_textEdit78.Color.Name)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2857,7 +2857,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067247))
-                    Writer.WriteString(CStr(Spin6.EditValue))
+                    Writer.WriteString(CStr(spinEdit25.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2865,7 +2865,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067271))
-                    Writer.WriteString(CStr(OptionSpinEdit16.EditValue))
+                    Writer.WriteString(CStr(spinEdit49.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2873,7 +2873,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067321))
-                    Writer.WriteString(CStr(Spin4.EditValue))
+                    Writer.WriteString(CStr(spinEdit26.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2881,7 +2881,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067357))
-                    Writer.WriteString(CStr(Spin3.EditValue))
+                    Writer.WriteString(CStr(spinEdit27.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2889,7 +2889,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067379))
-                    Writer.WriteString(CStr(Spin1.EditValue))
+                    Writer.WriteString(CStr(spinEdit28.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2897,7 +2897,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066904))
-                    Writer.WriteString(CStr(Spin2.EditValue))
+                    Writer.WriteString(CStr(spinEdit29.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2938,7 +2938,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067037))
-                    Writer.WriteString(CStr(OptionTextEdit37.EditValue))
+                    Writer.WriteString(CStr(_textEdit79.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3010,7 +3010,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066698))
-                    Writer.WriteString(CStr(OptionTextEdit38.EditValue))
+                    Writer.WriteString(CStr(_textEdit80.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3026,7 +3026,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066753))
-                    Writer.WriteString(CStr(OptionTextEdit39.EditValue))
+                    Writer.WriteString(CStr(TE_BarkodTamamenYapistirIsaretinden_Sonra.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3074,7 +3074,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066410))
-                    Writer.WriteString(CStr(OptionTextEdit40.EditValue))
+                    Writer.WriteString(CStr(textEdit82.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3082,7 +3082,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066440))
-                    Writer.WriteString(CStr(OptionTextEdit41.EditValue))
+                    Writer.WriteString(CStr(TE_BarkodTamamenYapisma.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3090,7 +3090,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066494))
-                    Writer.WriteString(CStr(OptionTextEdit42.EditValue))
+                    Writer.WriteString(CStr(TE_RastgelePart.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3122,7 +3122,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066538))
-                    Writer.WriteString(CStr(Spin7.EditValue))
+                    Writer.WriteString(CStr(spinEdit30.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3130,7 +3130,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066588))
-                    Writer.WriteString(CStr(Check1.Checked))
+                    Writer.WriteString(CStr(chkIsNotDiscount.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3138,7 +3138,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066617))
-                    Writer.WriteString(CStr(Spin8.EditValue))
+                    Writer.WriteString(CStr(spinEdit31.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3146,7 +3146,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066608))
-                    Writer.WriteString(CStr(Check3.Checked))
+                    Writer.WriteString(CStr(ChEd_BarkodTamamenYapistirIsareti.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3154,7 +3154,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066140))
-                    Writer.WriteString(CStr(Check2.Checked))
+                    Writer.WriteString(CStr(ChEd_BarkodTamamenYapisma.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3162,7 +3162,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066124))
-                    Writer.WriteString(CStr(Check4.Checked))
+                    Writer.WriteString(CStr(checkEdit22.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3189,7 +3189,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066184))
-                    Writer.WriteString(CStr(Spin9.EditValue))
+                    Writer.WriteString(CStr(spinEdit32.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3197,7 +3197,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010998))
-                    Writer.WriteString(CStr(OptionTextEdit43.EditValue))
+                    Writer.WriteString(CStr(TE_TUMU_Part.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3213,7 +3213,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010515))
-                    Writer.WriteString(CStr(OptionSpinEdit17.EditValue))
+                    Writer.WriteString(CStr(spinEdit50.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3245,7 +3245,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1144010571))
-                    Writer.WriteString(CStr(GetCheck1.Checked))
+                    Writer.WriteString(CStr(checkEdit42.Checked))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3301,7 +3301,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143066359))
-                    Writer.WriteString(CStr(OptionTextEdit44.EditValue))
+                    Writer.WriteString(CStr(textEdit86.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -3317,7 +3317,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143065883))
-                    Writer.WriteString(OptionTextBox18.Text)
+                    Writer.WriteString(textEdit87.Text)
                     Writer.WriteEndElement()
                 Catch ex As Exception
 

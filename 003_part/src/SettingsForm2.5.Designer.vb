@@ -16,7 +16,7 @@ Partial NotInheritable Class SettingsForm2
     Friend WithEvents simpleButton15 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit51 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label45 As System.Windows.Forms.Label
-    Friend WithEvents lang_cmb As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CompareThemeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents simpleButton16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents textEdit52 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents appli As DevExpress.XtraEditors.LabelControl

@@ -19,7 +19,7 @@ Partial Class SettingsForm2
     Friend WithEvents _groupControl22 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label50 As System.Windows.Forms.Label
     Friend WithEvents _checkEdit11 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents _lookUpEdit19 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelControl68 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _groupControl23 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _colorEdit19 As DevExpress.XtraEditors.ColorEdit
@@ -50,7 +50,7 @@ Partial Class SettingsForm2
     Friend WithEvents _simpleButton39 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupControl25 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label54 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit20 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _colorEdit21 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents _label55 As System.Windows.Forms.Label
     Friend WithEvents _colorEdit22 As DevExpress.XtraEditors.ColorEdit
@@ -75,7 +75,7 @@ Partial Class SettingsForm2
     Friend WithEvents _simpleButton41 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupControl26 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label59 As System.Windows.Forms.Label
-    Friend WithEvents _lookUpEdit21 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _colorEdit24 As DevExpress.XtraEditors.ColorEdit
     Friend WithEvents _label60 As System.Windows.Forms.Label
     Friend WithEvents _colorEdit25 As DevExpress.XtraEditors.ColorEdit

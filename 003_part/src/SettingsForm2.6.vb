@@ -73,7 +73,7 @@ Partial Public NotInheritable Class SettingsForm2
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
-            LookUpEdit1.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144112021)).Value)
+            _lookUpEdit15.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144112021)).Value)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            LookUpEdit2.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143058849)).Value)
+            _lookUpEdit16.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143058849)).Value)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class SettingsForm2
             ' Boolean.Parse accepts "true" or "false" in any case, with surrounding spaces, so "
             ' TRUE " gives True. "1", "yes" or an empty value throw, and the checkbox stays as it
             ' was. This holds for every Checked assignment below.
-            GetSecondCheckEdit.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144344265)).Value)
+            chkHideOnWebsite.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144344265)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059553)).Value)
+            _textEdit44.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059553)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -179,11 +179,11 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetTwentyFirstTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059529)).Value)
+            textEdit124.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059529)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059581)).Value)
+            _textEdit112.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059581)).Value)
         Catch ex As Exception
         End Try
 
@@ -224,35 +224,35 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057512)).Value)
+            textEdit135.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057512)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057556)).Value)
+            textEdit137.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057556)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057547)).Value)
+            _textEdit115.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057547)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057575)).Value)
+            textEdit136.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057575)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057618)).Value)
+            _textEdit116.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057618)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057280)).Value)
+            textEdit148.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057280)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057264)).Value)
+            _textEdit117.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057264)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit292.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057305)).Value)
+            spinEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057305)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -261,19 +261,19 @@ Partial Public NotInheritable Class SettingsForm2
             ' is assigned. Only a missing element leaves a colour editor unchanged. "Red" loads as
             ' red, but "#FF0000" or "255, 0, 0" becomes the zero colour. This applies to every
             ' FromName assignment below.
-            GetColorEdit41.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057320)).Value)
+            textEdit149.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057320)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit36.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057292)).Value)
+            textEdit150.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057292)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit38.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057364)).Value)
+            textEdit151.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057364)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit402.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057353)).Value)
+            checkEdit26.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057353)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit52.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057408)).Value)
+            textEdit138.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057408)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -297,55 +297,55 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit54.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056898)).Value)
+            textEdit139.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056898)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit44.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056960)).Value)
+            checkEdit23.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056960)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057653)).Value)
+            textEdit140.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057653)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057647)).Value)
+            textEdit141.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057647)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit142.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057154)).Value)
+            spinEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057154)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit58.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056944)).Value)
+            textEdit142.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056944)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit62.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056968)).Value)
+            textEdit143.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056968)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit60.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057024)).Value)
+            textEdit144.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057024)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit45.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057041)).Value)
+            checkEdit24.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057041)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetNineteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056176)).Value)
+            textEdit125.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056176)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetEighteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056219)).Value)
+            textEdit126.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056219)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetFirstSpinEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056247)).Value)
+            PriceSpinEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056247)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetFirstColorEdit.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056237)).Value)
+            textEdit127.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056237)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -353,15 +353,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetSecondColorEdit.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056307)).Value)
+            textEdit128.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056307)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetFirstCheckEdit.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056299)).Value)
+            checkEdit44.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056299)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit46.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057028)).Value)
+            textEdit146.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057028)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -369,30 +369,30 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit48.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057066)).Value)
+            textEdit147.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057066)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit43.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057094)).Value)
+            checkEdit25.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057094)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057191)).Value)
+            textEdit145.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057191)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057239)).Value)
+            _textEdit118.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057239)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057224)).Value)
+            spinEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057224)).Value)
         Catch ex As Exception
         End Try
         Try
             ' EditValue receives the raw string here, not an Integer. The stored type differs from
             ' the Integer.Parse fields around it, and an empty element clears the editor.
-            GetFirstTextEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143057100)).Value
+            textEdit152.EditValue = root.Element(CallerVerifier.GetString2(-1143057100)).Value
         Catch ex As Exception
         End Try
         Try
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057826)).Value)
+            _textEdit119.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057826)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -408,11 +408,11 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit65.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057121)).Value)
+            textEdit153.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057121)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetColorEdit69.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056672)).Value)
+            textEdit154.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056672)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -420,19 +420,19 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetCheckEdit64.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056687)).Value)
+            checkEdit27.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056687)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit76.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261475)).Value)
+            textEdit155.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261475)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetTextEdit74.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261531)).Value)
+            textEdit156.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261531)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit81.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261556)).Value)
+            spinEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261556)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -441,47 +441,47 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetColorEdit78.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144261571)).Value)
+            textEdit157.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144261571)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit80.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144261627)).Value)
+            checkEdit28.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144261627)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056893)).Value)
+            _textEdit122.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056893)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetFifthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056877)).Value)
+            PathTextBox.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056877)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetFourthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056403)).Value)
+            ExportTextBox.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056403)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetThirdTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056397)).Value)
+            ExtraTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056397)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSecondTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056446)).Value)
+            ExtraTextEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056446)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTwelfthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056431)).Value)
+            ExtraTextEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056431)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetEleventhTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056475)).Value)
+            _textEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056475)).Value)
         Catch ex As Exception
         End Try
 
@@ -496,7 +496,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetEighthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056534)).Value)
+            txtAliasDisplay.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056534)).Value)
         Catch ex As Exception
         End Try
 
@@ -521,12 +521,12 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetFourteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056587)).Value)
+            txtAliasItmcode.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056587)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetThirteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056635)).Value)
+            txtPriceSaleMin.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056635)).Value)
         Catch ex As Exception
         End Try
 
@@ -566,7 +566,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetTwentySecondTextEdit.Text = root.Element(CallerVerifier.GetString2(-1143056325)).Value
+            textEdit129.Text = root.Element(CallerVerifier.GetString2(-1143056325)).Value
         Catch ex As Exception
         End Try
 
@@ -576,7 +576,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetTwentyThirdTextEdit.Text = root.Element(CallerVerifier.GetString2(-1143055895)).Value
+            textEdit130.Text = root.Element(CallerVerifier.GetString2(-1143055895)).Value
         Catch ex As Exception
         End Try
 
@@ -866,7 +866,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            LookUpEdit3.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070644)).Value)
+            _lookUpEdit17.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070644)).Value)
         Catch ex As Exception
         End Try
 
@@ -999,17 +999,17 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            LookUpEdit6.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069783)).Value)
+            _lookUpEdit13.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069783)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069776)).Value)
+            _textEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069776)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069797)).Value)
+            _textEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069797)).Value)
         Catch ex As Exception
         End Try
 
@@ -1019,27 +1019,27 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069834)).Value)
+            _textEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069834)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070671)).Value)
+            _textEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070671)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070716)).Value)
+            _textEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070716)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit12.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069882)).Value)
+            _checkEdit40.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069882)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            LookUpEdit7.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144342837)).Value)
+            _lookUpEdit14.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144342837)).Value)
         Catch ex As Exception
         End Try
 
@@ -1049,17 +1049,17 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069910)).Value)
+            _textEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069910)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069889)).Value)
+            _textEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069889)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069949)).Value)
+            _textEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069949)).Value)
         Catch ex As Exception
         End Try
 
@@ -1080,7 +1080,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            CheckEdit13.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069521)).Value)
+            _checkEdit41.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069521)).Value)
         Catch ex As Exception
         End Try
 
@@ -1090,107 +1090,107 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetCheckEdit66.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068401)).Value)
+            _checkEdit11.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068401)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069542)).Value)
+            spinEdit56.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069542)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069590)).Value)
+            spinEdit57.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069590)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069569)).Value)
+            spinEdit58.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069569)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069629)).Value)
+            _textEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069629)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit37.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069609)).Value)
+            _textEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069609)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit09.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069659)).Value)
+            spinEdit59.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069659)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit08.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069685)).Value)
+            spinEdit60.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069685)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit07.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069672)).Value)
+            spinEdit61.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069672)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit06.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069202)).Value)
+            spinEdit62.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069202)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit05.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069188)).Value)
+            spinEdit63.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069188)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit04.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069245)).Value)
+            spinEdit64.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069245)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit03.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069231)).Value)
+            spinEdit65.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069231)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit02.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069280)).Value)
+            spinEdit66.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069280)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit38.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069259)).Value)
+            _textEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069259)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069286)).Value)
+            spinEdit67.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069286)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069330)).Value)
+            spinEdit68.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069330)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069316)).Value)
+            spinEdit69.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069316)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069376)).Value)
+            spinEdit70.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069376)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069355)).Value)
+            spinEdit75.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069355)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069380)).Value)
+            spinEdit74.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069380)).Value)
         Catch ex As Exception
         End Try
 
@@ -1205,81 +1205,81 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068931)).Value)
+            spinEdit76.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068931)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068989)).Value)
+            spinEdit77.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068989)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068970)).Value)
+            spinEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068970)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068993)).Value)
+            spinEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068993)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069044)).Value)
+            spinEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069044)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069040)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            GetSpinEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069084)).Value)
+            _spinEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069040)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069068)).Value)
+            spinEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069084)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069094)).Value)
+            spinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069068)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit39.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069144)).Value)
+            spinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069094)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069123)).Value)
+            _textEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069144)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit40.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069181)).Value)
+            spinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069123)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069168)).Value)
+            _textEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069181)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068698)).Value)
+            spinEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069168)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit41.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068722)).Value)
+            spinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068698)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068713)).Value)
+            _textEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068722)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            spinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068713)).Value)
         Catch ex As Exception
         End Try
 
@@ -1312,63 +1312,63 @@ Partial Public NotInheritable Class SettingsForm2
 
 
         Try
-            GetCheckEdit35.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068445)).Value)
+            _checkEdit12.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068445)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit33.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068427)).Value)
+            _checkEdit13.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068427)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit34.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068449)).Value)
+            _checkEdit14.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068449)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit40.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068509)).Value)
+            _checkEdit15.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068509)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit39.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068489)).Value)
+            _checkEdit16.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068489)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit38.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068518)).Value)
+            _checkEdit17.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068518)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit37.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068562)).Value)
+            checkEdit20.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068562)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            GetCheckEdit41.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144517526)).Value)
+            checkEdit43.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144517526)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit42.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068558)).Value)
+            _textEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068558)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit45.Text = root.Element(CallerVerifier.GetString2(-1143068584)).Value
+            textEdit131.Text = root.Element(CallerVerifier.GetString2(-1143068584)).Value
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit48.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068616)).Value)
+            textEdit133.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068616)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit46.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068657)).Value)
+            textEdit134.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068657)).Value)
         Catch ex As Exception
         End Try
 
@@ -1378,42 +1378,42 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetSpinEdit54.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068185)).Value)
+            spinEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068185)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068222)).Value)
+            _textEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068222)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit56.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068256)).Value)
+            checkEdit46.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068256)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetCheckEdit57.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068278)).Value)
+            checkEdit45.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068278)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit61.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068259)).Value)
+            spinEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068259)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit44.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068318)).Value)
+            _textEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068318)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068341)).Value)
+            spinEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068341)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068333)).Value)
+            spinEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068333)).Value)
         Catch ex As Exception
         End Try
 
@@ -1423,22 +1423,22 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            GetCheckEdit65.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143058869)).Value)
+            checkEdit21.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143058869)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpinEdit67.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1142061376)).Value)
+            spinEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1142061376)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetSpin2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068751)).Value)
+            spinEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068751)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetTextEdit70.Text = root.Element(CallerVerifier.GetString2(-1143068122)).Value
+            textEdit132.Text = root.Element(CallerVerifier.GetString2(-1143068122)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1454,15 +1454,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetSpin8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067925)).Value)
+            spinEdit71.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067925)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpin7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067906)).Value)
+            spinEdit72.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067906)).Value)
         Catch ex As Exception
         End Try
         Try
-            GetSpinEdit71.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067977)).Value)
+            spinEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067977)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1474,19 +1474,19 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            GetSpin6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068085)).Value)
+            spinEdit73.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068085)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit45.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068067)).Value)
+            _textEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068067)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit46.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302082)).Value)
+            _textEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302082)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit47.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302130)).Value)
+            _textEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302130)).Value)
         Catch ex As Exception
         End Try
 
@@ -1519,7 +1519,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit48.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302249)).Value)
+            _textEdit37.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302249)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1591,11 +1591,11 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit49.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067718)).Value)
+            _textEdit38.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067718)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit50.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067724)).Value)
+            _textEdit39.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067724)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1679,27 +1679,27 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            Spin6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067247)).Value)
+            spinEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067247)).Value)
         Catch ex As Exception
         End Try
         Try
-            NumberEdit51.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067271)).Value)
+            _textEdit41.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067271)).Value)
         Catch ex As Exception
         End Try
         Try
-            Spin4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067321)).Value)
+            spinEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067321)).Value)
         Catch ex As Exception
         End Try
         Try
-            Spin3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067357)).Value)
+            spinEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067357)).Value)
         Catch ex As Exception
         End Try
         Try
-            Spin1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067379)).Value)
+            spinEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067379)).Value)
         Catch ex As Exception
         End Try
         Try
-            Spin2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066904)).Value)
+            spinEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066904)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1719,7 +1719,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            NumberEdit52.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067037)).Value)
+            _textEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067037)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1789,15 +1789,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit22.EditValue = root.Element(CallerVerifier.GetString2(-1143066410)).Value
+            _textEdit106.EditValue = root.Element(CallerVerifier.GetString2(-1143066410)).Value
         Catch ex As Exception
         End Try
         Try
-            TextEdit23.EditValue = root.Element(CallerVerifier.GetString2(-1143066440)).Value
+            _textEdit110.EditValue = root.Element(CallerVerifier.GetString2(-1143066440)).Value
         Catch ex As Exception
         End Try
         Try
-            TextEdit24.EditValue = root.Element(CallerVerifier.GetString2(-1143066494)).Value
+            _textEdit111.EditValue = root.Element(CallerVerifier.GetString2(-1143066494)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1813,27 +1813,27 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            Spin7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066538)).Value)
+            spinEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066538)).Value)
         Catch ex As Exception
         End Try
         Try
-            Check1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066588)).Value)
+            chkIsNotDiscount.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066588)).Value)
         Catch ex As Exception
         End Try
         Try
-            Spin8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066617)).Value)
+            spinEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066617)).Value)
         Catch ex As Exception
         End Try
         Try
-            Check3.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066608)).Value)
+            ChEd_BarkodTamamenYapistirIsareti.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066608)).Value)
         Catch ex As Exception
         End Try
         Try
-            Check2.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066140)).Value)
+            ChEd_BarkodTamamenYapisma.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066140)).Value)
         Catch ex As Exception
         End Try
         Try
-            Check4.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066124)).Value)
+            checkEdit22.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066124)).Value)
         Catch ex As Exception
         End Try
 
@@ -1842,7 +1842,7 @@ Partial Public NotInheritable Class SettingsForm2
         ' integer, control jumps to the outer Catch. The splash form is closed, the error is
         ' shown, and no field from Lookup2 to ProviderTextEdit is loaded.
         Try
-            Spin9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066184)).Value)
+            spinEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066184)).Value)
             Try
                 ' Lookup2 is the only field whose Catch supplies a fallback. Absent or non-integer
                 ' text sets it to 1 instead of keeping its previous value, so "abc" gives 1. It
@@ -1863,7 +1863,7 @@ Partial Public NotInheritable Class SettingsForm2
             Try
                 ' Everything from here to ProviderTextEdit sits inside the outer Try. These fields
                 ' load only when Spin9 did.
-                NumberEdit53.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
+                _textEdit113.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1871,7 +1871,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                NumberEdit54.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010515)).Value)
+                _textEdit114.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010515)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1887,7 +1887,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                GetCheck1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010571)).Value)
+                checkEdit42.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010571)).Value)
             Catch ex As Exception
             End Try
             Try

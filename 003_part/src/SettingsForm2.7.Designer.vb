@@ -52,7 +52,7 @@ Partial Public NotInheritable Class SettingsForm2
     Friend WithEvents labelControl89 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl90 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label70 As System.Windows.Forms.Label
-    Friend WithEvents lookUpEdit23 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents checkEdit22 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents groupControl30 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents lookUpEdit24 As DevExpress.XtraEditors.LookUpEdit

@@ -12,7 +12,7 @@ Partial Public Class SettingsForm2
         Try
             ' A new style editor is built only when this call returns False.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144288287)) = False Then
-                Dim editorForm As New StyleEditorForm(StyleEdit1, GetText1, StyleEdit2, GetColor1, GetColor3, GetColor2, GetCheck1, GetLookUp1)
+                Dim editorForm As New StyleEditorForm(StyleEdit1, GetText1, StyleEdit2, GetColor1, GetColor3, GetColor2, checkEdit42, GetLookUp1)
                 ' As an owned form, the editor stays above this window and is minimized and closed
                 ' with it.
                 AddOwnedForm(editorForm)
@@ -25,11 +25,11 @@ Partial Public Class SettingsForm2
     Private Sub NormalizeFirstText(sender As Object, e As EventArgs)
         ' The field's current text goes in and the returned value replaces it; each path field
         ' below repeats this.
-        FirstPathTextEdit.Text = AppHelper.BrowseForExistingFile(FirstPathTextEdit.Text, False, String.Empty)
+        txtPriceBuyCT.Text = AppHelper.BrowseForExistingFile(txtPriceBuyCT.Text, False, String.Empty)
     End Sub
 
     Private Sub NormalizeSecondText(sender As Object, e As EventArgs)
-        SecondPathTextEdit.Text = AppHelper.BrowseForExistingFile(SecondPathTextEdit.Text, False, String.Empty)
+        txtPricePV.Text = AppHelper.BrowseForExistingFile(txtPricePV.Text, False, String.Empty)
     End Sub
 
     Private Sub NormalizeThirdText(sender As Object, e As EventArgs)
@@ -37,7 +37,7 @@ Partial Public Class SettingsForm2
     End Sub
 
     Private Sub NormalizeFourthText(sender As Object, e As EventArgs)
-        FourthPathTextEdit.Text = AppHelper.BrowseForExistingFile(FourthPathTextEdit.Text, False, String.Empty)
+        txtPriceCTML.Text = AppHelper.BrowseForExistingFile(txtPriceCTML.Text, False, String.Empty)
     End Sub
 
     Private Sub CloseMenuItemClick(sender As Object, e As ItemClickEventArgs)
@@ -71,7 +71,7 @@ Partial Public Class SettingsForm2
     End Sub
 
     Private Sub NormalizeTenthText(sender As Object, e As EventArgs)
-        TenthPathTextEdit.Text = AppHelper.BrowseForExistingFile(TenthPathTextEdit.Text, False, String.Empty)
+        txtPriceDF.Text = AppHelper.BrowseForExistingFile(txtPriceDF.Text, False, String.Empty)
     End Sub
 
     Private Sub ExecuteCommandClick(sender As Object, e As EventArgs)
@@ -114,13 +114,13 @@ Partial Public Class SettingsForm2
         LocationTextEdit.Text = AppHelper.BrowseForExistingFile(LocationTextEdit.Text, False, String.Empty)
     End Sub
     Private Sub NormalizeThirteenthText(sender As Object, e As EventArgs)
-        ThirteenthPathTextEdit.Text = AppHelper.BrowseForExistingFile(ThirteenthPathTextEdit.Text, False, String.Empty)
+        txtPriceSaleMax.Text = AppHelper.BrowseForExistingFile(txtPriceSaleMax.Text, False, String.Empty)
     End Sub
     Private Sub NormalizeFourteenthText(sender As Object, e As EventArgs)
         BatchTextEdit.Text = AppHelper.BrowseForExistingFile(BatchTextEdit.Text, False, String.Empty)
     End Sub
     Private Sub NormalizeFifteenthText(sender As Object, e As EventArgs)
-        FifteenthPathTextEdit.Text = AppHelper.BrowseForExistingFile(FifteenthPathTextEdit.Text, False, String.Empty)
+        txtPriceBuyDF.Text = AppHelper.BrowseForExistingFile(txtPriceBuyDF.Text, False, String.Empty)
     End Sub
 
 End Class

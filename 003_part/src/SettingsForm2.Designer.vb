@@ -92,7 +92,7 @@ Partial NotInheritable Class SettingsForm2
         Me.spinEdit62 = New DevExpress.XtraEditors.SpinEdit()
         Me.simpleButton57 = New DevExpress.XtraEditors.SimpleButton()
         Me.textEdit139 = New DevExpress.XtraEditors.TextEdit()
-        Me.comboBoxEdit2 = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.Combo1 = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.checkEdit42 = New DevExpress.XtraEditors.CheckEdit()
         Me.label117 = New Windows.Forms.Label()
         Me.label118 = New Windows.Forms.Label()
@@ -100,9 +100,9 @@ Partial NotInheritable Class SettingsForm2
         Me.checkEdit43 = New DevExpress.XtraEditors.CheckEdit()
         Me.checkEdit44 = New DevExpress.XtraEditors.CheckEdit()
         Me.checkEdit45 = New DevExpress.XtraEditors.CheckEdit()
-        Me.lookUpEdit28 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Lookup2 = New DevExpress.XtraEditors.LookUpEdit()
         Me.label119 = New Windows.Forms.Label()
-        Me.lookUpEdit29 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit51 = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl128 = New DevExpress.XtraEditors.LabelControl()
         Me.labelControl129 = New DevExpress.XtraEditors.LabelControl()
         Me.label120 = New Windows.Forms.Label()
@@ -111,7 +111,7 @@ Partial NotInheritable Class SettingsForm2
         Me.simpleButton58 = New DevExpress.XtraEditors.SimpleButton()
         Me.groupControl45 = New DevExpress.XtraEditors.GroupControl()
         Me.label121 = New System.Windows.Forms.Label()
-        Me.lookUpEdit30 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
         Me.colorEdit61 = New DevExpress.XtraEditors.ColorEdit()
         Me.label122 = New System.Windows.Forms.Label()
         Me.checkEdit46 = New DevExpress.XtraEditors.CheckEdit()
@@ -182,9 +182,9 @@ Partial NotInheritable Class SettingsForm2
         Me.labelControl136 = New DevExpress.XtraEditors.LabelControl()
         Me.textEdit157 = New DevExpress.XtraEditors.TextEdit()
         Me.groupControl47 = New DevExpress.XtraEditors.GroupControl()
-        Me.lookUpEdit31 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFirstLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl137 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit32 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit78 = New DevExpress.XtraEditors.LookUpEdit()
         Me.NameTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.NameLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.TitleTextBox2 = New DevExpress.XtraEditors.TextEdit()
@@ -221,7 +221,7 @@ Partial NotInheritable Class SettingsForm2
         Me.ThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ThemeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LanguageLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.LanguageLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSecondLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ServerSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
         Me.ServerGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
@@ -266,7 +266,7 @@ Partial NotInheritable Class SettingsForm2
         Me.StyleLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ShowHintCheckEdit = New DevExpress.XtraEditors.CheckEdit()
         Me.FooterTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.CategoryLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetThirdLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.RegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.TitleLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.SaveButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
@@ -309,7 +309,7 @@ Partial NotInheritable Class SettingsForm2
         Me.CommentTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ExportButton = New DevExpress.XtraEditors.SimpleButton()
         Me.CommentLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GroupLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFourthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.GroupLabel = New System.Windows.Forms.Label()
         Me.ProviderTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ProviderLabel = New DevExpress.XtraEditors.LabelControl()
@@ -403,9 +403,9 @@ Partial NotInheritable Class SettingsForm2
         Me.labelControl27 = New DevExpress.XtraEditors.LabelControl()
         Me.lookUpEdit9 = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl28 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit10 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit80 = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl29 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit11 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit82 = New DevExpress.XtraEditors.LookUpEdit()
         Me.barButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
         Me._barButtonItem32 = New DevExpress.XtraBars.BarButtonItem()
         Me._groupControl16 = New DevExpress.XtraEditors.GroupControl()
@@ -420,7 +420,7 @@ Partial NotInheritable Class SettingsForm2
         Me._textEdit22 = New DevExpress.XtraEditors.TextEdit()
         Me._labelControl30 = New DevExpress.XtraEditors.LabelControl()
         Me._label35 = New System.Windows.Forms.Label()
-        Me._lookUpEdit12 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFifthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me._barButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
         Me.txtAliasDisplay = New DevExpress.XtraEditors.TextEdit()
         Me._labelControl31 = New DevExpress.XtraEditors.LabelControl()
@@ -476,15 +476,15 @@ Partial NotInheritable Class SettingsForm2
         Me._labelControl50 = New DevExpress.XtraEditors.LabelControl()
         Me.gcAliasUnit = New DevExpress.XtraEditors.GroupControl()
         Me._label40 = New System.Windows.Forms.Label()
-        Me.lkeUnitIvt = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSixthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.lblUom = New System.Windows.Forms.Label()
-        Me.lkeUom = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.lblItmGrpCode = New System.Windows.Forms.Label()
-        Me.lkeCategoryItmAlias = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Lookup1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.lblItmCategory = New System.Windows.Forms.Label()
-        Me.lkeItmCategory = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp3 = New DevExpress.XtraEditors.LookUpEdit()
         Me.lblItmType = New System.Windows.Forms.Label()
-        Me.lkeItmType = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
         Me._simpleButton7 = New DevExpress.XtraEditors.SimpleButton()
         Me.txtSkuAlias = New DevExpress.XtraEditors.TextEdit()
         Me.lblSkuAlias = New DevExpress.XtraEditors.LabelControl()
@@ -506,7 +506,7 @@ Partial NotInheritable Class SettingsForm2
         Me.simpleButton15 = New DevExpress.XtraEditors.SimpleButton()
         Me.textEdit51 = New DevExpress.XtraEditors.TextEdit()
         Me.label45 = New System.Windows.Forms.Label()
-        Me.lang_cmb = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CompareThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.simpleButton16 = New DevExpress.XtraEditors.SimpleButton()
         Me.textEdit52 = New DevExpress.XtraEditors.TextEdit()
         Me.appli = New DevExpress.XtraEditors.LabelControl()
@@ -575,7 +575,7 @@ Partial NotInheritable Class SettingsForm2
         Me._groupControl22 = New DevExpress.XtraEditors.GroupControl()
         Me._label50 = New System.Windows.Forms.Label()
         Me._checkEdit11 = New DevExpress.XtraEditors.CheckEdit()
-        Me._lookUpEdit19 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelControl68 = New DevExpress.XtraEditors.LabelControl()
         Me._groupControl23 = New DevExpress.XtraEditors.GroupControl()
         Me._colorEdit19 = New DevExpress.XtraEditors.ColorEdit()
@@ -606,7 +606,7 @@ Partial NotInheritable Class SettingsForm2
         Me._simpleButton39 = New DevExpress.XtraEditors.SimpleButton()
         Me._groupControl25 = New DevExpress.XtraEditors.GroupControl()
         Me._label54 = New System.Windows.Forms.Label()
-        Me._lookUpEdit20 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
         Me._colorEdit21 = New DevExpress.XtraEditors.ColorEdit()
         Me._label55 = New System.Windows.Forms.Label()
         Me._colorEdit22 = New DevExpress.XtraEditors.ColorEdit()
@@ -631,7 +631,7 @@ Partial NotInheritable Class SettingsForm2
         Me._simpleButton41 = New DevExpress.XtraEditors.SimpleButton()
         Me._groupControl26 = New DevExpress.XtraEditors.GroupControl()
         Me._label59 = New System.Windows.Forms.Label()
-        Me._lookUpEdit21 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
         Me._colorEdit24 = New DevExpress.XtraEditors.ColorEdit()
         Me._label60 = New System.Windows.Forms.Label()
         Me._colorEdit25 = New DevExpress.XtraEditors.ColorEdit()
@@ -687,7 +687,7 @@ Partial NotInheritable Class SettingsForm2
         Me.labelControl89 = New DevExpress.XtraEditors.LabelControl()
         Me.labelControl90 = New DevExpress.XtraEditors.LabelControl()
         Me.label70 = New System.Windows.Forms.Label()
-        Me.lookUpEdit23 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
         Me.checkEdit22 = New DevExpress.XtraEditors.CheckEdit()
         Me.groupControl30 = New DevExpress.XtraEditors.GroupControl()
         Me.lookUpEdit24 = New DevExpress.XtraEditors.LookUpEdit()
@@ -1173,7 +1173,7 @@ Partial NotInheritable Class SettingsForm2
         Me.spinEdit62.Name = "spinEdit62"
         Me.simpleButton57.Name = "simpleButton57"
         Me.textEdit139.Name = "textEdit139"
-        Me.comboBoxEdit2.Name = "comboBoxEdit2"
+        Me.Combo1.Name = "comboBoxEdit2"
         Me.checkEdit42.Name = "checkEdit42"
         Me.label117.Name = "label117"
         Me.label118.Name = "label118"
@@ -1181,9 +1181,9 @@ Partial NotInheritable Class SettingsForm2
         Me.checkEdit43.Name = "checkEdit43"
         Me.checkEdit44.Name = "checkEdit44"
         Me.checkEdit45.Name = "checkEdit45"
-        Me.lookUpEdit28.Name = "lookUpEdit28"
+        Me.Lookup2.Name = "lookUpEdit28"
         Me.label119.Name = "label119"
-        Me.lookUpEdit29.Name = "lookUpEdit29"
+        Me.GetLookUpEdit51.Name = "lookUpEdit29"
         Me.labelControl128.Name = "labelControl128"
         Me.labelControl129.Name = "labelControl129"
         Me.label120.Name = "label120"
@@ -1192,7 +1192,7 @@ Partial NotInheritable Class SettingsForm2
         Me.simpleButton58.Name = "simpleButton58"
         Me.groupControl45.Name = "groupControl45"
         Me.label121.Name = "label121"
-        Me.lookUpEdit30.Name = "lookUpEdit30"
+        Me.GetLookUpEdit3.Name = "lookUpEdit30"
         Me.colorEdit61.Name = "colorEdit61"
         Me.label122.Name = "label122"
         Me.checkEdit46.Name = "checkEdit46"
@@ -1262,9 +1262,9 @@ Partial NotInheritable Class SettingsForm2
         Me.labelControl136.Name = "labelControl136"
         Me.textEdit157.Name = "textEdit157"
         Me.groupControl47.Name = "groupControl47"
-        Me.lookUpEdit31.Name = "lookUpEdit31"
+        Me.GetFirstLookUpEdit.Name = "lookUpEdit31"
         Me.labelControl137.Name = "labelControl137"
-        Me.lookUpEdit32.Name = "lookUpEdit32"
+        Me.GetLookUpEdit78.Name = "lookUpEdit32"
         Me.NameTextBox.Name = "NameTextBox"
         Me.NameLabel2.Name = "NameLabel2"
         Me.TitleTextBox2.Name = "TitleTextBox2"
@@ -1283,7 +1283,7 @@ Partial NotInheritable Class SettingsForm2
         Me.ThemeLookUp.Name = "ThemeLookUp"
         Me.ThemeLabel.Name = "ThemeLabel"
         Me.LanguageLabel.Name = "LanguageLabel"
-        Me.LanguageLookUp.Name = "LanguageLookUp"
+        Me.GetSecondLookUpEdit.Name = "LanguageLookUp"
         Me.RegionLabel.Name = "RegionLabel"
         Me.ServerSearchLookUp.Name = "ServerSearchLookUp"
         Me.ServerLabel.Name = "ServerLabel"
@@ -1324,7 +1324,7 @@ Partial NotInheritable Class SettingsForm2
         Me.StyleCaptionLabel.Name = "StyleCaptionLabel"
         Me.StyleLookUp.Name = "StyleLookUp"
         Me.ShowHintCheckEdit.Name = "ShowHintCheckEdit"
-        Me.CategoryLookUp.Name = "CategoryLookUp"
+        Me.GetThirdLookUpEdit.Name = "CategoryLookUp"
         Me.RegionLookUp.Name = "RegionLookUp"
         Me.TitleLabel2.Name = "TitleLabel2"
         Me.NameTextEdit.Name = "NameTextEdit"
@@ -1366,7 +1366,7 @@ Partial NotInheritable Class SettingsForm2
         Me.CommentTextEdit.Name = "CommentTextEdit"
         Me.ExportButton.Name = "ExportButton"
         Me.CommentLabel.Name = "CommentLabel"
-        Me.GroupLookUp.Name = "GroupLookUp"
+        Me.GetFourthLookUpEdit.Name = "GroupLookUp"
         Me.GroupLabel.Name = "GroupLabel"
         Me.ProviderTextEdit.Name = "ProviderTextEdit"
         Me.ProviderLabel.Name = "ProviderLabel"
@@ -1457,9 +1457,9 @@ Partial NotInheritable Class SettingsForm2
         Me.labelControl27.Name = "labelControl27"
         Me.lookUpEdit9.Name = "lookUpEdit9"
         Me.labelControl28.Name = "labelControl28"
-        Me.lookUpEdit10.Name = "lookUpEdit10"
+        Me.GetLookUpEdit80.Name = "lookUpEdit10"
         Me.labelControl29.Name = "labelControl29"
-        Me.lookUpEdit11.Name = "lookUpEdit11"
+        Me.GetLookUpEdit82.Name = "lookUpEdit11"
         Me._groupControl16.Name = "_groupControl16"
         Me._label27.Name = "_label27"
         Me._label28.Name = "_label28"
@@ -1472,7 +1472,7 @@ Partial NotInheritable Class SettingsForm2
         Me._textEdit22.Name = "_textEdit22"
         Me._labelControl30.Name = "_labelControl30"
         Me._label35.Name = "_label35"
-        Me._lookUpEdit12.Name = "_lookUpEdit12"
+        Me.GetFifthLookUpEdit.Name = "_lookUpEdit12"
         Me.txtAliasDisplay.Name = "txtAliasDisplay"
         Me._labelControl31.Name = "_labelControl31"
         Me.txtAliasItmcode.Name = "txtAliasItmcode"
@@ -1527,15 +1527,15 @@ Partial NotInheritable Class SettingsForm2
         Me._labelControl50.Name = "_labelControl50"
         Me.gcAliasUnit.Name = "gcAliasUnit"
         Me._label40.Name = "_label40"
-        Me.lkeUnitIvt.Name = "lkeUnitIvt"
+        Me.GetSixthLookUpEdit.Name = "lkeUnitIvt"
         Me.lblUom.Name = "lblUom"
-        Me.lkeUom.Name = "lkeUom"
+        Me.GetLookUp1.Name = "lkeUom"
         Me.lblItmGrpCode.Name = "lblItmGrpCode"
-        Me.lkeCategoryItmAlias.Name = "lkeCategoryItmAlias"
+        Me.Lookup1.Name = "lkeCategoryItmAlias"
         Me.lblItmCategory.Name = "lblItmCategory"
-        Me.lkeItmCategory.Name = "lkeItmCategory"
+        Me.GetLookUp3.Name = "lkeItmCategory"
         Me.lblItmType.Name = "lblItmType"
-        Me.lkeItmType.Name = "lkeItmType"
+        Me.GetLookUp2.Name = "lkeItmType"
         Me._simpleButton7.Name = "_simpleButton7"
         Me.txtSkuAlias.Name = "txtSkuAlias"
         Me.lblSkuAlias.Name = "lblSkuAlias"
@@ -1557,7 +1557,7 @@ Partial NotInheritable Class SettingsForm2
         Me.simpleButton15.Name = "simpleButton15"
         Me.textEdit51.Name = "textEdit51"
         Me.label45.Name = "label45"
-        Me.lang_cmb.Name = "lang_cmb"
+        Me.CompareThemeLookUp.Name = "lang_cmb"
         Me.simpleButton16.Name = "simpleButton16"
         Me.textEdit52.Name = "textEdit52"
         Me.appli.Name = "appli"
@@ -1622,7 +1622,7 @@ Partial NotInheritable Class SettingsForm2
         Me._groupControl22.Name = "_groupControl22"
         Me._label50.Name = "_label50"
         Me._checkEdit11.Name = "_checkEdit11"
-        Me._lookUpEdit19.Name = "_lookUpEdit19"
+        Me.OptionLookUpEdit1.Name = "_lookUpEdit19"
         Me._labelControl68.Name = "_labelControl68"
         Me._groupControl23.Name = "_groupControl23"
         Me._colorEdit19.Name = "_colorEdit19"
@@ -1652,7 +1652,7 @@ Partial NotInheritable Class SettingsForm2
         Me._simpleButton39.Name = "_simpleButton39"
         Me._groupControl25.Name = "_groupControl25"
         Me._label54.Name = "_label54"
-        Me._lookUpEdit20.Name = "_lookUpEdit20"
+        Me.OptionLookUpEdit2.Name = "_lookUpEdit20"
         Me._colorEdit21.Name = "_colorEdit21"
         Me._label55.Name = "_label55"
         Me._colorEdit22.Name = "_colorEdit22"
@@ -1676,7 +1676,7 @@ Partial NotInheritable Class SettingsForm2
         Me._simpleButton41.Name = "_simpleButton41"
         Me._groupControl26.Name = "_groupControl26"
         Me._label59.Name = "_label59"
-        Me._lookUpEdit21.Name = "_lookUpEdit21"
+        Me.OptionLookUpEdit3.Name = "_lookUpEdit21"
         Me._colorEdit24.Name = "_colorEdit24"
         Me._label60.Name = "_label60"
         Me._colorEdit25.Name = "_colorEdit25"
@@ -1731,7 +1731,7 @@ Partial NotInheritable Class SettingsForm2
         Me.labelControl89.Name = "labelControl89"
         Me.labelControl90.Name = "labelControl90"
         Me.label70.Name = "label70"
-        Me.lookUpEdit23.Name = "lookUpEdit23"
+        Me.OptionLookUpEdit4.Name = "lookUpEdit23"
         Me.checkEdit22.Name = "checkEdit22"
         Me.groupControl30.Name = "groupControl30"
         Me.lookUpEdit24.Name = "lookUpEdit24"
@@ -2103,10 +2103,10 @@ Partial NotInheritable Class SettingsForm2
             Me.textEdit132, Me.groupControl43, Me.label111, Me.textEdit133, Me.label112, Me.textEdit134, _
             Me.label113, Me.textEdit135, Me.label114, Me.textEdit136, Me.label115, Me.textEdit137, _
             Me.label116, Me.textEdit138, Me.groupControl44, Me.spinEdit62, Me.simpleButton57, Me.textEdit139, _
-            Me.comboBoxEdit2, Me.checkEdit42, Me.label117, Me.label118, Me.spinEdit63, Me.checkEdit43, _
-            Me.checkEdit44, Me.checkEdit45, Me.lookUpEdit28, Me.label119, Me.lookUpEdit29, Me.labelControl128, _
+            Me.Combo1, Me.checkEdit42, Me.label117, Me.label118, Me.spinEdit63, Me.checkEdit43, _
+            Me.checkEdit44, Me.checkEdit45, Me.Lookup2, Me.label119, Me.GetLookUpEdit51, Me.labelControl128, _
             Me.labelControl129, Me.label120, Me.spinEdit64, Me.textEdit140, Me.simpleButton58, Me.groupControl45, _
-            Me.label121, Me.lookUpEdit30, Me.colorEdit61, Me.label122, Me.checkEdit46, Me.colorEdit62, _
+            Me.label121, Me.GetLookUpEdit3, Me.colorEdit61, Me.label122, Me.checkEdit46, Me.colorEdit62, _
             Me.label123, Me.colorEdit63, Me.label124, Me.spinEdit65, Me.label125, Me.textEdit141, _
             Me.labelControl130, Me.textEdit142, Me.labelControl131, Me.simpleButton59, Me.textEdit143, Me.spinEdit66, _
             Me.labelControl133, Me.simpleButton60, Me.textEdit144, Me.groupControl46, Me.spinEdit67, Me.label126, _
@@ -2117,25 +2117,25 @@ Partial NotInheritable Class SettingsForm2
             Me.simpleButton67, Me.textEdit151, Me.spinEdit74, Me.spinEdit75, Me.label133, Me.simpleButton68, _
             Me.textEdit152, Me.label134, Me.simpleButton69, Me.textEdit153, Me.label135, Me.textEdit154, _
             Me.label136, Me.textEdit155, Me.label137, Me.textEdit156, Me.spinEdit76, Me.spinEdit77, _
-            Me.labelControl134, Me.labelControl135, Me.labelControl136, Me.textEdit157, Me.groupControl47, Me.lookUpEdit31, _
-            Me.labelControl137, Me.lookUpEdit32, Me.NameTextBox, Me.NameLabel2, Me.TitleTextBox2, Me.TitleLabel, _
+            Me.labelControl134, Me.labelControl135, Me.labelControl136, Me.textEdit157, Me.groupControl47, Me.GetFirstLookUpEdit, _
+            Me.labelControl137, Me.GetLookUpEdit78, Me.NameTextBox, Me.NameLabel2, Me.TitleTextBox2, Me.TitleLabel, _
             Me.DetailsGroup, Me.CountSpinEdit, Me.CountCaptionLabel, Me.EnabledCheckEdit, Me.HistoryGroup, Me.LimitSpinEdit, _
             Me.LimitCaptionLabel, Me.PathTextBox, Me.PathLabel2, Me.UserTextBox, Me.UserLabel, Me.ThemeLookUp, _
-            Me.ThemeLabel, Me.LanguageLabel, Me.LanguageLookUp, Me.RegionLabel, Me.ServerSearchLookUp, Me.ServerLabel, _
+            Me.ThemeLabel, Me.LanguageLabel, Me.GetSecondLookUpEdit, Me.RegionLabel, Me.ServerSearchLookUp, Me.ServerLabel, _
             Me.ProfileLookUp, Me.ProfileLabel, Me.SearchTextBox, Me.SearchLabel, Me.FilterTextBox, Me.FilterLabel, _
             Me.SortLookUp, Me.ReportGroup, Me.ReportTextBox, Me.ReportLabel, Me.ExportTextBox, Me.ExportLabel, _
             Me.ExportGroup, Me.ImportTextBox, Me.ImportLabel, Me.NoteTextBox, Me.NoteLabel, Me.NotesGroup, _
             Me.DisplayGroup, Me.NetworkGroup, Me.SecurityGroup, Me.AccessGroup, Me.ColorGroup, Me.TimeoutSpinEdit, _
             Me.TimeoutCaptionLabel, Me.RetrySpinEdit, Me.RetryCaptionLabel, Me.VisibleCheckEdit, Me.ColorTextBox, Me.ColorLabel, _
             Me.FontLookUp, Me.FontCaptionLabel, Me.SizeCaptionLabel, Me.SizeLookUp, Me.StyleCaptionLabel, Me.StyleLookUp, _
-            Me.ShowHintCheckEdit, Me.CategoryLookUp, Me.RegionLookUp, Me.TitleLabel2, Me.NameTextEdit, Me.ActiveCheckEdit, _
+            Me.ShowHintCheckEdit, Me.GetThirdLookUpEdit, Me.RegionLookUp, Me.TitleLabel2, Me.NameTextEdit, Me.ActiveCheckEdit, _
             Me.CodeCaptionLabel, Me.BrowseButton2, Me.CodeTextEdit, Me.QuantitySpinEdit, Me.QuantityLabel, Me.IncrementButton, _
             Me.DescriptionTextEdit, Me.SupplierTextEdit, Me.SupplierLabel, Me.PriceSpinEdit, Me.PriceLabel, Me.ResetButton2, _
             Me.ExtraTextEdit, Me.UnitTextEdit, Me.UnitLabel, Me.NoteTextEdit, Me.DetailsLabel, Me.HintLabel2, _
             Me.StockSpinEdit, Me.ClearButton, Me.ColorTextEdit, Me.WeightSpinEdit, Me.SearchButton, Me.SizeTextEdit, _
             Me.SizeLabel, Me.WeightLabel, Me.LengthSpinEdit, Me.ApplyButton2, Me.ExtraTextEdit2, Me.HeightSpinEdit, _
             Me.CancelButton, Me.ModelTextEdit, Me.RefreshButton, Me.ModelLabel, Me.CommentTextEdit, Me.ExportButton, _
-            Me.CommentLabel, Me.GroupLookUp, Me.GroupLabel, Me.ProviderTextEdit, Me.ProviderLabel, Me.StatusLookUp, _
+            Me.CommentLabel, Me.GetFourthLookUpEdit, Me.GroupLabel, Me.ProviderTextEdit, Me.ProviderLabel, Me.StatusLookUp, _
             Me.StatusLabel, Me.PrintButton, Me.LocationTextEdit, Me.LocationLabel, Me.TagTextEdit, Me.TagLabel, _
             Me.BatchTextEdit, Me.BatchLabel, Me.DeleteButton, Me.ExtraTextEdit3, Me.label8, Me.lookUpEdit8, _
             Me.groupControl11, Me.labelControl17, Me.textEdit12, Me.labelControl18, Me.textEdit13, Me.labelControl19, _
@@ -2150,9 +2150,9 @@ Partial NotInheritable Class SettingsForm2
             Me.label21, Me.colorEdit11, Me.label22, Me.colorEdit12, Me.label23, Me.checkEdit8, _
             Me.colorEdit13, Me.label24, Me.colorEdit14, Me.label25, Me.colorEdit15, Me.label26, _
             Me.simpleButton1, Me.simpleButton2, Me.simpleButton3, Me.simpleButton4, Me.simpleButton5, Me.labelControl27, _
-            Me.lookUpEdit9, Me.labelControl28, Me.lookUpEdit10, Me.labelControl29, Me.lookUpEdit11, Me._groupControl16, _
+            Me.lookUpEdit9, Me.labelControl28, Me.GetLookUpEdit80, Me.labelControl29, Me.GetLookUpEdit82, Me._groupControl16, _
             Me._label27, Me._label28, Me._label29, Me._label30, Me._label31, Me._label32, _
-            Me._label33, Me.txtQtyUnit, Me._textEdit22, Me._labelControl30, Me._label35, Me._lookUpEdit12, _
+            Me._label33, Me.txtQtyUnit, Me._textEdit22, Me._labelControl30, Me._label35, Me.GetFifthLookUpEdit, _
             Me.txtAliasDisplay, Me._labelControl31, Me.txtAliasItmcode, Me.LabelControl118, Me.txtPriceSaleMin, Me.LabelControl113, _
             Me.txtPriceSaleMax, Me.LabelControl114, Me.txtPriceBuyDF, Me._labelControl35, Me.txtPriceBuyCT, Me._labelControl36, _
             Me.txtPricePV, Me.LabelControl117, Me.txtPriceCTML, Me.LabelControl116, Me.txtPriceDF, Me.LabelControl115, _
@@ -2162,12 +2162,12 @@ Partial NotInheritable Class SettingsForm2
             Me.lblTextColor, Me._colorEdit18, Me._label38, Me.chkHideOnWebsite, Me.spnPercentDisCountCT, Me.lblPriceCT, _
             Me.lblPriceCTCurrency, Me.LabelControl124, Me._textEdit40, Me.LabelControl127, Me.btnPriceNPP, Me.chkIsNotDiscount, _
             Me.txtPriceFinal, Me._labelControl49, Me._textEdit42, Me._labelControl50, Me.gcAliasUnit, Me._label40, _
-            Me.lkeUnitIvt, Me.lblUom, Me.lkeUom, Me.lblItmGrpCode, Me.lkeCategoryItmAlias, Me.lblItmCategory, _
-            Me.lkeItmCategory, Me.lblItmType, Me.lkeItmType, Me._simpleButton7, Me.txtSkuAlias, Me.lblSkuAlias, _
+            Me.GetSixthLookUpEdit, Me.lblUom, Me.GetLookUp1, Me.lblItmGrpCode, Me.Lookup1, Me.lblItmCategory, _
+            Me.GetLookUp3, Me.lblItmType, Me.GetLookUp2, Me._simpleButton7, Me.txtSkuAlias, Me.lblSkuAlias, _
             Me.btnAddAliasItem, Me.txtBarcodeAlias, Me.btnorderProductAlias, Me.onglet_dash, Me.onglet_dash_txt, Me.simpleButton10, _
             Me.onglet_dashtxt4, Me.onglet_dashtxt3, Me.onglet_dashtxt2, Me.onglet_dashtxt1, Me.onglet_dash_lab, Me.simpleButton13, _
             Me.textEdit49, Me.simpleButton14, Me.textEdit50, Me.simpleButton15, Me.textEdit51, Me.label45, _
-            Me.lang_cmb, Me.simpleButton16, Me.textEdit52, Me.appli, Me.groupControl19, Me.labelControl53, _
+            Me.CompareThemeLookUp, Me.simpleButton16, Me.textEdit52, Me.appli, Me.groupControl19, Me.labelControl53, _
             Me.simpleButton17, Me.textEdit53, Me.bestwebvendu, Me.simpleButton18, Me.textEdit54, Me.labelControl55, _
             Me.simpleButton19, Me.textEdit55, Me.labelControl56, Me.simpleButton20, Me.textEdit56, Me.labelControl57, _
             Me.simpleButton21, Me.textEdit57, Me.labelControl58, Me.simpleButton22, Me.textEdit58, Me.labelControl59, _
@@ -2177,16 +2177,16 @@ Partial NotInheritable Class SettingsForm2
             Me.simpleButton29, Me.textEdit65, Me.label47, Me.simpleButton30, Me.textEdit66, Me.labelControl65, _
             Me.simpleButton31, Me.textEdit67, Me._simpleButton32, Me._textEdit68, Me._label48, Me._simpleButton33, _
             Me._textEdit69, Me._label49, Me._groupControl20, Me._labelControl66, Me._textEdit70, Me._textEdit71, _
-            Me._labelControl67, Me._groupControl21, Me._groupControl22, Me._label50, Me._checkEdit11, Me._lookUpEdit19, _
+            Me._labelControl67, Me._groupControl21, Me._groupControl22, Me._label50, Me._checkEdit11, Me.OptionLookUpEdit1, _
             Me._labelControl68, Me._groupControl23, Me._colorEdit19, Me._label51, Me._checkEdit12, Me._colorEdit20, _
             Me._label52, Me._textEdit72, Me._labelControl69, Me._labelControl70, Me._simpleButton34, Me._textEdit73, _
             Me._simpleButton35, Me._textEdit74, Me._label53, Me._labelControl71, Me._simpleButton36, Me._textEdit75, _
             Me._labelControl72, Me._simpleButton37, Me._textEdit76, Me._groupControl24, Me._checkEdit13, Me._textEdit77, _
-            Me._simpleButton38, Me._labelControl73, Me._simpleButton39, Me._groupControl25, Me._label54, Me._lookUpEdit20, _
+            Me._simpleButton38, Me._labelControl73, Me._simpleButton39, Me._groupControl25, Me._label54, Me.OptionLookUpEdit2, _
             Me._colorEdit21, Me._label55, Me._colorEdit22, Me._label56, Me._colorEdit23, Me._label57, _
             Me._checkEdit14, Me._spinEdit9, Me._label58, Me._textEdit78, Me._labelControl74, Me._textEdit79, _
             Me._labelControl75, Me._checkEdit15, Me._checkEdit16, Me._labelControl76, Me._checkEdit17, Me._simpleButton40, _
-            Me._textEdit80, Me._labelControl77, Me._simpleButton41, Me._groupControl26, Me._label59, Me._lookUpEdit21, _
+            Me._textEdit80, Me._labelControl77, Me._simpleButton41, Me._groupControl26, Me._label59, Me.OptionLookUpEdit3, _
             Me._colorEdit24, Me._label60, Me._colorEdit25, Me._label61, Me.CE_BarkodTamamenYapistirIsareti, Me.ChEd_BarkodTamamenYapistirIsareti, _
             Me.SE_BarkodTamamenYapistirIsareti, Me.TE_BarkodTamamenYapistirIsaretinden_Sonra, Me.LabelControl103, Me.textEdit82, Me.LabelControl102, Me.SimpleButton11, _
             Me.TE_BarkodTamamenYapisma, Me.ChEd_BarkodTamamenYapisma, Me.checkEdit20, Me.TE_RastgelePart, Me.LabelControl139, Me.TE_TUMU_Part, _
@@ -2196,7 +2196,7 @@ Partial NotInheritable Class SettingsForm2
             Me.simpleButton44, Me.TE_RenkListesi_RenkNoKodu, Me.labelControl84, Me.groupControl28, Me.textEdit89, Me.TE_RenkListesi_ListedeGorunecekRenk, _
             Me.LabelControl51, Me.labelControl87, Me.simpleButton45, Me.textEdit91, Me.textEdit92, Me.labelControl88, _
             Me.groupControl29, Me.textEdit93, Me.textEdit94, Me.labelControl89, Me.labelControl90, Me.label70, _
-            Me.lookUpEdit23, Me.checkEdit22, Me.groupControl30, Me.lookUpEdit24, Me.labelControl91, Me.labelControl92, _
+            Me.OptionLookUpEdit4, Me.checkEdit22, Me.groupControl30, Me.lookUpEdit24, Me.labelControl91, Me.labelControl92, _
             Me.lookUpEdit25, Me.simpleButton46, Me.textEdit95, Me.labelControl93, Me.simpleButton47, Me.groupControl31, _
             Me.label71, Me.lookUpEdit26, Me.colorEdit30, Me.label72, Me.colorEdit31, Me.label73, _
             Me.colorEdit32, Me.label74, Me.checkEdit23, Me.spinEdit12, Me.label75, Me.textEdit96, _

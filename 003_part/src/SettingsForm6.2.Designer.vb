@@ -1,28 +1,28 @@
 Partial Class SettingsForm6
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents textEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit72 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents simpleButton5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents checkEdit9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GetCheck2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents labelControl15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookUpEdit5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents groupControl9 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents label11 As Label
-    Friend WithEvents textEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit52 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents label12 As Label
     Friend WithEvents spinEdit5 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents checkEdit10 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents barButtonItem3 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents tabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GetTabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents groupControl10 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents simpleButton6 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents labelControl16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents memoEdit1 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents textEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetMemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GetTextEdit172 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl17 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label13 As Label
     Friend WithEvents spinEdit6 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents textEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PasswordEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents label14 As Label
     Friend WithEvents simpleButton7 As DevExpress.XtraEditors.SimpleButton
@@ -30,19 +30,19 @@ Partial Class SettingsForm6
     Friend WithEvents checkEdit11 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents groupControl11 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents labelControl19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit62 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit7 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl21 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents checkEdit12 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents textEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit9 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents labelControl23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents textEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit142 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents spinEdit7 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents simpleButton8 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton9 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents textEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit17 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl24 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookUpEdit6 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents checkEdit13 As DevExpress.XtraEditors.CheckEdit
@@ -56,7 +56,7 @@ Partial Class SettingsForm6
     Friend WithEvents lookUpEdit7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl27 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents lookUpEdit8 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents textEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTextEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents labelControl28 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents tabPage6 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents checkEdit15 As DevExpress.XtraEditors.CheckEdit

@@ -106,7 +106,7 @@ Partial Public NotInheritable Class SettingsForm6
                 list.Add(item.Caption)
             Next
 
-            GridHelper.FillComboBoxItems(GetComboBox1, list, True, 12, False)
+            GridHelper.FillComboBoxItems(_comboBox1, list, True, 12, False)
         Catch
         End Try
     End Sub
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class SettingsForm6
 
             ' The view's columns are looked up by name only after binding, so the data source must
             ' be set first.
-            GetGrid1.DataSource = dt
+            gridControl1.DataSource = dt
             GridView1.Columns(CallerVerifier.GetString2(-1144325792)).Width = 200
             GridView1.Columns(CallerVerifier.GetString2(-1144325805)).Width = 200
 
@@ -176,13 +176,13 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub SetupItemComboColumns()
         Try
-            If Not GetGrid1.RepositoryItems.Contains(_comboBoxItem) Then
+            If Not gridControl1.RepositoryItems.Contains(_comboBoxItem) Then
                 Dim names As List(Of String)
                 names = AppHelper.GetPrinterNamesWithExtras(True, True)
 
                 Call GridHelper.FillRepositoryComboBoxItems(_comboBoxItem, names, True, 12)
 
-                GetGrid1.RepositoryItems.Add(_comboBoxItem)
+                gridControl1.RepositoryItems.Add(_comboBoxItem)
                 GridView1.Columns(CallerVerifier.GetString2(-1144325792)).ColumnEdit = _comboBoxItem
                 GridView1.Columns(CallerVerifier.GetString2(-1144325805)).ColumnEdit = _comboBoxItem
             End If
@@ -254,14 +254,14 @@ Partial Public NotInheritable Class SettingsForm6
     Private Sub PopulateSkinNames()
         Try
             Dim items As DevExpress.XtraEditors.Controls.ComboBoxItemCollection
-            items = SkinComboBox.Properties.Items
+            items = comboBox2.Properties.Items
             ' Batching the adds between BeginUpdate and EndUpdate lets the list refresh once
             ' instead of once per skin.
             items.BeginUpdate()
             For Each skin As DevExpress.Skins.SkinContainer In DevExpress.Skins.SkinManager.Default.Skins
                 items.Add(skin.SkinName)
             Next
-            SkinComboBox.Properties.Sorted = True
+            comboBox2.Properties.Sorted = True
             items.EndUpdate()
         Catch
         End Try

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class SettingsForm6
     Friend WithEvents labelControl40 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents tabPage7 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents gridControl1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdViewGaliyaKamutMutamAvour As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents labelControl41 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents tabPage8 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents groupControl15 As DevExpress.XtraEditors.GroupControl
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class SettingsForm6
     Friend WithEvents checkEdit18 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents checkEdit19 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents labelControl43 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents lookUpEdit10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetSearchLookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents simpleButton11 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents simpleButton12 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents comboBox2 As DevExpress.XtraEditors.ComboBoxEdit
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class SettingsForm6
     Friend WithEvents label18 As System.Windows.Forms.Label
     Friend WithEvents spinEdit11 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents label19 As System.Windows.Forms.Label
-    Friend WithEvents lookUpEdit11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents labelControl47 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents groupControl19 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents spinEdit12 As DevExpress.XtraEditors.SpinEdit

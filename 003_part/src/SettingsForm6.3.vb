@@ -25,10 +25,10 @@ Partial Public NotInheritable Class SettingsForm6
             ' assignment. A stored "True" or "False" string loads; a value that cannot become
             ' Boolean throws and stops the load.
             OptionCheck13.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144015560), False)
-            HatasizIzolasyonCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518391), False)
-            HataliIzolasyonCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144520225), False)
-            SadeceMKolonCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144324900), False)
-            ArkaplanAcikCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144519995), False)
+            _checkEdit7.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518391), False)
+            _checkEdit8.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144520225), False)
+            _checkEdit34.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144324900), False)
+            _checkEdit35.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144519995), False)
             ' Color.FromName does not throw on a name it does not know. It returns a colour with
             ' all ARGB components zero, so a mistyped stored name shows as a fully transparent
             ' colour.
@@ -36,20 +36,20 @@ Partial Public NotInheritable Class SettingsForm6
             GenelToplamYazisiRenk.Color = Color.FromName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517947), CallerVerifier.GetString2(-1144517974)))
             OzelAttributeArkaplanRenk.Color = Color.FromName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144507771), CallerVerifier.GetString2(-1144507783)))
             OldContinue.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518017), CallerVerifier.GetString2(-1144291504))
-            NoKdvViewCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144507720), False)
-            KoliSayisiCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517641), False)
-            TercumanAutoCompleteTextEdit.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144163779), String.Empty)
+            _checkEdit36.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144507720), False)
+            _checkEdit37.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517641), False)
+            _textEdit3.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144163779), String.Empty)
             AdditionalSpecCodeAutoCompleteTextEdit_Additional2.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144163826), String.Empty)
-            AdditionalTextEdit3.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144163697), String.Empty)
-            CustomerWarningCountTextEdit.Color = Color.FromName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517670), CallerVerifier.GetString2(-1144517714)))
+            _textEdit4.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144163697), String.Empty)
+            _textEdit5.Color = Color.FromName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517670), CallerVerifier.GetString2(-1144517714)))
             CustomerWarningCountTextEditInfo.Color = Color.FromName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517703), CallerVerifier.GetString2(-1144517747)))
             CustomerWarningCountTextEditAccept.Color = Color.FromName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517730), CallerVerifier.GetString2(-1144517786)))
             ' The GML and BML save counts share one default argument, and the two Continue spins
             ' below share another. Giving one side of a pair its own default needs its own
             ' argument here. The string read from the registry or the default is converted to the
             ' spin's numeric value on assignment, so text that is not a number throws.
-            GMLSaveCountNumericEdit.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517773), CallerVerifier.GetString2(-1144033904))
-            BMLSaveCountNumericEdit.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517823), CallerVerifier.GetString2(-1144033904))
+            _textEdit6.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517773), CallerVerifier.GetString2(-1144033904))
+            _textEdit49.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517823), CallerVerifier.GetString2(-1144033904))
             LimitTextBox.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)
             NoteTextBox.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144172690), String.Empty)
             BalanceDayAddingText.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144172676), String.Empty)
@@ -58,14 +58,14 @@ Partial Public NotInheritable Class SettingsForm6
             MinimumSpin.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517861), CallerVerifier.GetString2(-1144099316))
             GMLContinue.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517845), CallerVerifier.GetString2(-1144033397))
             BMLContinue.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517827), CallerVerifier.GetString2(-1144033397))
-            IsTreeViewListTypeCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517392), False)
+            _checkEdit38.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517392), False)
             ' DBNull.Value is the default here instead of an empty string. A missing value leaves
             ' the lookup with no selection rather than with "" as its edit value.
             BMLSendMailAddress.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144511753), DBNull.Value)
-            InsuranceMailAddressEdit.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144281877), DBNull.Value)
-            MailAddressEdit3.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144834562), DBNull.Value)
-            MailAddressEdit4.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142120919), DBNull.Value)
-            GoogleMapsCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517526), False)
+            _textEdit50.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144281877), DBNull.Value)
+            _textEdit51.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144834562), DBNull.Value)
+            _textEdit52.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142120919), DBNull.Value)
+            _checkEdit39.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517526), False)
             ' The default is True, so this option and the others loaded with a True default (04,
             ' GetCheckEdit1, 03, 02 and bigsendingdapproadviceday) start switched on until the
             ' user saves them off.
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class SettingsForm6
             BigMailPassword.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480086), String.Empty)
             BigMailUserName.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144494402), String.Empty)
             GetTextEdit1.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144382150), String.Empty)
-            GetCheckEdit1.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144247033), True)
+            checkEdit23.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144247033), True)
             ' Integer.Parse throws on an empty string. This check leaves the lookup at its current
             ' value when nothing was stored, and only a non-empty value is parsed. Non-numeric
             ' text still throws and stops the load.
@@ -88,16 +88,16 @@ Partial Public NotInheritable Class SettingsForm6
             OptionCheck03.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144340446), True)
             PathTextBox.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144347090), String.Empty)
             OptionCheck02.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517566), True)
-            FromMailInfoEdit1.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144128595), CallerVerifier.GetString2(-1144116718))
-            GetTextEdit22.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144128591), String.Empty)
-            GetCheckEdit2.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False)
+            _textEdit53.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144128595), CallerVerifier.GetString2(-1144116718))
+            textEdit36.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144128591), String.Empty)
+            checkEdit24.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517607), False)
             DescriptionTextBox.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142489048), String.Empty)
-            BigExtraOptionCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517140), False)
-            GetSpinEdit2.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143665595), CallerVerifier.GetString2(-1144099316))
+            _checkEdit40.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517140), False)
+            spinEdit10.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143665595), CallerVerifier.GetString2(-1144099316))
             BigSendInOrderMailForCustomerText.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143776577), String.Empty)
-            GetTextEdit32.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143778103), String.Empty)
+            textEdit37.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143778103), String.Empty)
             GetMemoEdit1.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143778092), String.Empty)
-            GetCheckEdit3.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144303704), False)
+            checkEdit10.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144303704), False)
             ' Runs right after GetCheckEdit3.Checked is loaded, so it sees the stored state rather
             ' than the earlier one. Moving it above that line changes what it sees. It is called
             ' with Nothing for both sender and e.
@@ -108,7 +108,7 @@ Partial Public NotInheritable Class SettingsForm6
             ' Only this value goes through DecryptIfNeeded. CStr turns the Object from GetValue
             ' into the String that call takes. A missing value reaches it as "".
             BigSendInOrderMailForAgentTextLanguage.Text = DataAccess.DecryptIfNeeded(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144303776), String.Empty)))
-            BigSendInOrderMailForAgentTextCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144303759), False)
+            EnabledCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144303759), False)
             ' The default is the Integer 10. Assigning it to Text converts it, so a missing value
             ' shows "10".
             CarpyKoliIcerigiSiralanacakColumn.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144303801), 10)
@@ -117,33 +117,33 @@ Partial Public NotInheritable Class SettingsForm6
             ' This lookup has no empty check. When the value name is missing, the Integer default
             ' 0 is converted to "0" for Integer.Parse, and the lookup gets 0.
             GetLookUpEdit2.EditValue = Integer.Parse(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518124), 0))
-            GetCheckEdit5.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480246), False)
-            GetCheckEdit6.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480556), False)
-            BigDataEntrySlipCustomerNameFilterVisibility.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143957857), False)
+            checkEdit16.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480246), False)
+            checkEdit17.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142480556), False)
+            RequiredCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143957857), False)
             OptionCheck12.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517303), False)
             GetLookUpEdit4.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142488364), DBNull.Value)
             GetLookUpEdit3.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142488826), DBNull.Value)
             GetSearchLookUpEdit1.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142488654), DBNull.Value)
-            GetTextEdit10.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144503264), String.Empty)
-            GetCheckEdit7.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328789), False)
+            textEdit18.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144503264), String.Empty)
+            checkEdit18.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328789), False)
             SearchTextBox.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144325737), String.Empty)
-            GetTextEdit6.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328366), String.Empty)
+            textEdit19.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328366), String.Empty)
             Bigsmalsendermail_cc_address_text.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144117404), String.Empty)
             ' The Integer default 0 is converted on assignment, so a missing value shows the text
             ' "0". The same applies at the order-slip e-mail language field further down.
             SmallSendMailCcAddressOrderSlipLanguage.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118496), 0)
-            GetTextEdit3.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328379), String.Empty)
-            GetTextEdit2.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144117424), String.Empty)
-            GetTextEdit152.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328619), String.Empty)
-            GetTextEdit16.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328642), String.Empty)
-            GetTextEdit14.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328628), String.Empty)
-            GetTextEdit12.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328328), String.Empty)
-            GetTextEdit5.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144105847), String.Empty)
+            textEdit20.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328379), String.Empty)
+            textEdit21.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144117424), String.Empty)
+            textEdit22.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328619), String.Empty)
+            textEdit23.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328642), String.Empty)
+            textEdit24.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328628), String.Empty)
+            textEdit25.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328328), String.Empty)
+            textEdit26.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144105847), String.Empty)
             GetTextEdit172.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328297), String.Empty)
-            GetTextEdit112.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328555), String.Empty)
+            textEdit27.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328555), String.Empty)
             BigSendMailCcAddressOrderSlipEmailLanguage.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144117899), 0)
-            GetTextEdit132.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328592), String.Empty)
-            GetTextEdit122.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328602), String.Empty)
+            textEdit28.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328592), String.Empty)
+            textEdit29.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328602), String.Empty)
             BigOrderAddSendMailMessage.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144098548), String.Empty)
             InputText12.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143886063), String.Empty)
             BigDataEntryDomesticStateAdress.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143885762), String.Empty)
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class SettingsForm6
             ' Same guard as the Integer lookups, but the stored string is assigned without
             ' parsing, so the editor receives text rather than an Integer.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144106151), String.Empty) <> String.Empty Then
-                Bigsmallsendermail_suspiciousmailaddress_ssl_check_AdditionalCheck.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144106151))
+                _checkEdit1.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144106151))
             End If
             DataEntrySiparisAppCustomTecditDataLastEntryPersonScsaveAddress.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328767), String.Empty)
             DataEntryOrderNoReadCustomerFromAddress.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144328713), String.Empty)
@@ -179,16 +179,16 @@ Partial Public NotInheritable Class SettingsForm6
                 GetLookUp1.EditValue = Integer.Parse(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517136)))
             End If
             GetCheck2.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517154), False)
-            GetCheck1.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517212), False)
-            GetCheck4.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517245), False)
-            GetCheck3.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517227), False)
+            checkEdit11.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517212), False)
+            checkEdit12.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517245), False)
+            checkEdit13.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517227), False)
             OptionCheck11.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143653851), False)
-            BigDataEntryAddCustomerText.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1141924278), False)
-            GetTextEdit8.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143065984), String.Empty)
-            GetCheck7.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143065956), False)
-            GetCheck6.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142482090), False)
-            GetCheck8.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142464726), False)
-            GetCheck9.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143867757), False)
+            _checkEdit2.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1141924278), False)
+            textEdit30.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143065984), String.Empty)
+            checkEdit19.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143065956), False)
+            checkEdit20.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142482090), False)
+            checkEdit21.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142464726), False)
+            checkEdit22.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143867757), False)
             ' Each grid binding gets the stored value as a String (or "" when missing), the grid,
             ' its view and a lookup item. The fifth argument is joined from three parts around
             ' DataAccess.FormatLabelText. The checkbox loaded after each binding is skipped if the
@@ -201,37 +201,37 @@ Partial Public NotInheritable Class SettingsForm6
             OptionCheck10.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144834307), False)
             GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142120622), String.Empty)), ResultsGrid02, GridLayout03, _lookUpEditItem10, CStr(CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1144099841))
             OptionCheck08.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142120585), False)
-            GetSpin1.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143870825), CallerVerifier.GetString2(-1144099316))
-            GetTextEdit92.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059763), String.Empty)
-            GetSpin4.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059746), CallerVerifier.GetString2(-1144099316))
-            GetSpin3.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059806), CallerVerifier.GetString2(-1144099316))
-            GetSpin2.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059785), CallerVerifier.GetString2(-1144099316))
+            spinEdit6.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143870825), CallerVerifier.GetString2(-1144099316))
+            textEdit31.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059763), String.Empty)
+            spinEdit7.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059746), CallerVerifier.GetString2(-1144099316))
+            spinEdit8.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059806), CallerVerifier.GetString2(-1144099316))
+            spinEdit9.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059785), CallerVerifier.GetString2(-1144099316))
             ' The default here is the Integer -1, not DBNull.Value as in the other lookups, so a
             ' missing value gives the lookup -1 as its edit value.
             GetLookUp3.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059717), -1)
-            GetTextEdit13.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136830), String.Empty)
-            GetTextEdit123.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136812), String.Empty)
-            GetTextEdit11.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136838), String.Empty)
-            GetTextEdit102.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136883), String.Empty)
+            textEdit32.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136830), String.Empty)
+            textEdit33.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136812), String.Empty)
+            textEdit34.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136838), String.Empty)
+            textEdit35.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144136883), String.Empty)
             bigsenderimapadress.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481901), String.Empty)
-            GetTextEdit15.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481906), String.Empty)
+            textEdit17.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481906), String.Empty)
             GetTextEdit142.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481833), String.Empty)
             GetTextEdit17.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481775), String.Empty)
             NotesMemo.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142481733), String.Empty)
             bigsendereassadress.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
             bigsenderebranchcontrol.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
-            bigsendingdapproadviceday.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142105172), True)
+            _checkEdit3.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142105172), True)
             bigvaluationorderdetailsendermail.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142095167), String.Empty)
             bigvaluationorderdetaillastcheckdata.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142095538), String.Empty)
             bigsenderreplyadressmaininfofrommail.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144246947), String.Empty)
-            GetSpin5.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144397645), CallerVerifier.GetString2(-1144099316))
+            spinEdit5.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144397645), CallerVerifier.GetString2(-1144099316))
             VisibleCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143018113), False)
-            BigFirmSelectShowBody.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143018432), False)
+            _checkEdit4.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143018432), False)
             ActiveCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144889967), False)
             ' This binding and the FolderGrid2 one further down build the same fifth argument
             ' around DataAccess.AppDataFolderName and pass the same value for their last two
             ' arguments. They differ only in the stored value and the grid, view and lookup item.
-            GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142428186), String.Empty)), FolderGrid1, FolderGridView1, _lookUpEditItem5, CStr(CallerVerifier.GetString2(-1142428219) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1142428398)), CallerVerifier.GetString2(-1144222050), CallerVerifier.GetString2(-1144222050))
+            GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142428186), String.Empty)), _gridControl7, _gridView10, _lookUpEditItem5, CStr(CallerVerifier.GetString2(-1142428219) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1142428398)), CallerVerifier.GetString2(-1144222050), CallerVerifier.GetString2(-1144222050))
             CategoryLookup.EditValue = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143881605), DBNull.Value)
             QuantitySpin.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506))
             DegerlendirmeSigortaOzelsecret.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143066013), String.Empty)
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class SettingsForm6
             StepSpin.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143037308), CallerVerifier.GetString2(-1144099316))
             ReadOnlyCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143658426), False)
             TimeoutSpin.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144505134), CallerVerifier.GetString2(-1144099316))
-            FromMailInfoEdit2.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144143618), CallerVerifier.GetString2(-1144099316))
+            txt_montant_r.Value = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144143618), CallerVerifier.GetString2(-1144099316))
             ' Uses the same fifth argument as the ResultsGrid01 binding, but a different final
             ' argument.
             GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517585), String.Empty)), HistoryGrid, HistoryGridView, _lookUpEditItem1, CStr(CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1144216926))
@@ -250,14 +250,14 @@ Partial Public NotInheritable Class SettingsForm6
             ExportCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144841328), False)
             GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143211538), String.Empty)), LogGrid, LogGridView, _lookUpEditItem4, CStr(CallerVerifier.GetString2(-1142427734) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1142427823), String.Empty, False) & CallerVerifier.GetString2(-1144341662)), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1142122455))
             LogCheckBox.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143212005), False)
-            GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059824), String.Empty)), FolderGrid3, FolderGridView3, _lookUpEditItem11, CStr(CallerVerifier.GetString2(-1142427844) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1142427507))
-            OrderPathHeaderCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143046848), False)
-            GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341047), String.Empty)), FolderGrid2, FolderGridView2, _lookUpEditItem6, CStr(CallerVerifier.GetString2(-1142428219) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1142428398)), CallerVerifier.GetString2(-1144222050), CallerVerifier.GetString2(-1144222050))
-            BigControlHeaderCheckEdit.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341015), False)
+            GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143059824), String.Empty)), _gridControl8, _gridView11, _lookUpEditItem11, CStr(CallerVerifier.GetString2(-1142427844) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)), CallerVerifier.GetString2(-1144223305), CallerVerifier.GetString2(-1142427507))
+            _checkEdit5.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143046848), False)
+            GridHelper.BindLookUpColumn(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341047), String.Empty)), _gridControl9, _gridView12, _lookUpEditItem6, CStr(CallerVerifier.GetString2(-1142428219) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1142428398)), CallerVerifier.GetString2(-1144222050), CallerVerifier.GetString2(-1144222050))
+            _checkEdit6.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144341015), False)
             TreeViewToggleSwitch.IsOn = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143276952), False)
-            MailFolderTextEdit1.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720607), String.Empty)
-            MailFolderTextEdit2.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720632), String.Empty)
-            MailFolderTextEdit3.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720617), String.Empty)
+            InputText11.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720607), String.Empty)
+            _textEdit1.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720632), String.Empty)
+            _textEdit2.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720617), String.Empty)
             OtherMailSaveSentFolder.Text = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720653), String.Empty)
             OptionCheck01.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143647428), False)
             OptionCheck05.Checked = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144332200), False)

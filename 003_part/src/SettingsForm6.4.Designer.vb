@@ -36,7 +36,7 @@ Partial NotInheritable Class SettingsForm6
     Friend WithEvents SearchTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SearchLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents UnitLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents UnitLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ConditionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents HintLabel As System.Windows.Forms.Label
     Friend WithEvents MinimumSpin As DevExpress.XtraEditors.SpinEdit

@@ -19,10 +19,10 @@ Partial Public NotInheritable Class SettingsForm6
             ' so a checked box is stored as 1 and an unchecked one as 0. Every Checked and IsOn
             ' value below follows this rule.
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144015560), OptionCheck13.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518391), chkGalyaKesuyLakuach.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144520225), chkGalyaTsegBiklaVeDelivery.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144324900), chkGalyaBriut.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144519995), chkGalyaTafrit.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518391), _checkEdit46.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144520225), _checkEdit47.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144324900), _checkEdit48.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144519995), _checkEdit49.Checked, RegistryValueKind.DWord)
 
             ' Color.Name gives the colour name for a named colour, such as "Red", and hex ARGB
             ' digits otherwise. An opaque colour with red 30, green 144 and blue 200 is stored as
@@ -82,33 +82,33 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480086), txt_FileName_Letter_HorAvodotKniya.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144494402), txt_FileName_Letter_HashbonitMas_EtcMasofetPeraty.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144382150), GetTextEdit1.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144247033), GetCheckEdit1.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144247033), checkEdit23.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144149713), AppHelper.GetLookUpValueOrNull(GetLookUpEdit1, False), RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144340446), OptionCheck03.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517566), OptionCheck02.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144128591), GetTextEdit22.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144128591), textEdit36.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144128595), nm_num_Files_GalyaTompsonAitur.Value, RegistryValueKind.String)
 
             '' lables
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303704), GetCheckEdit3.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303704), checkEdit10.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303693), GetTextEdit52.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303742), GetTextEdit62.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303721), GetTextEdit7.Text, RegistryValueKind.String)
             ' Only this text is encrypted before it is stored, using LicenseManager.CipherKey.
             ' Whatever reads it back has to decrypt with the same key.
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303776), LicenseManager.EncryptText(txt_FileName_Lables_ProductNamePerty.Text, LicenseManager.CipherKey), RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303759), chk_TomsonLbl_tochenMutam.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303759), _checkEdit41.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303801), txt_Lables_MutamPriceEnglishCat.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144303787), GetTextEdit72.Text, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517607), GetCheckEdit2.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517607), checkEdit24.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142489048), DescriptionTextBox.Text, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517140), chkNoAssaf.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143665595), GetSpinEdit2.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517140), _checkEdit42.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143665595), spinEdit10.Value, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143776577), txt_Price_Hashbshb1.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778103), GetTextEdit32.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778103), textEdit37.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143778092), GetMemoEdit1.Text, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518067), GetTextEdit9.Text, RegistryValueKind.String)
@@ -116,34 +116,34 @@ Partial Public NotInheritable Class SettingsForm6
             ' rule applies.
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144518124), GetLookUpEdit2.EditValue, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480246), GetCheckEdit5.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480556), GetCheckEdit6.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143957857), chkAddPriceListToProductTemp.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480246), checkEdit16.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142480556), checkEdit17.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143957857), _checkEdit43.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517303), OptionCheck12.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488364), AppHelper.GetLookUpValueOrNull(GetLookUpEdit4, False), RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488826), AppHelper.GetLookUpValueOrNull(GetLookUpEdit3, False), RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142488654), AppHelper.GetSearchLookUpText(GetSearchLookUpEdit1), RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144503264), GetTextEdit10.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144503264), textEdit18.Text, RegistryValueKind.String)
 
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328789), GetCheckEdit7.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328789), checkEdit18.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144325737), SearchTextBox.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328366), GetTextEdit6.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328366), textEdit19.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117404), txt_TardesFilename1.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144118496), txt_TardesFilename2.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328379), GetTextEdit3.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117424), GetTextEdit2.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328619), GetTextEdit152.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328642), GetTextEdit16.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328628), GetTextEdit14.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328328), GetTextEdit12.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144105847), GetTextEdit5.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328379), textEdit20.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117424), textEdit21.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328619), textEdit22.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328642), textEdit23.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328628), textEdit24.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328328), textEdit25.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144105847), textEdit26.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328297), GetTextEdit172.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328555), GetTextEdit112.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328555), textEdit27.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144117899), txt_TochnitSachar.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328592), GetTextEdit132.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328602), GetTextEdit122.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328592), textEdit28.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144328602), textEdit29.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144098548), txt_PekudatHzmnaZarat.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143886063), InputText12.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143885762), txt_FileoutBarcodPointer.Text, RegistryValueKind.String)
@@ -173,32 +173,32 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143258132), AppHelper.GetLookUpValueOrNull(ModeLookup, False), RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517154), GetCheck2.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517212), GetCheck1.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517245), GetCheck4.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517227), GetCheck3.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517212), checkEdit11.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517245), checkEdit12.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144517227), checkEdit13.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143653851), OptionCheck11.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1141924278), chk_UpdatePriceVvhikumEsctKabala.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065984), GetTextEdit8.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065956), GetCheck7.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142482090), GetCheck6.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142464726), GetCheck8.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143867757), GetCheck9.Checked, RegistryValueKind.DWord)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143870825), GetSpin1.Value, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059763), GetTextEdit92.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059746), GetSpin4.Value, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059806), GetSpin3.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1141924278), _checkEdit44.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065984), textEdit30.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143065956), checkEdit19.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142482090), checkEdit20.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142464726), checkEdit21.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143867757), checkEdit22.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143870825), spinEdit6.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059763), textEdit31.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059746), spinEdit7.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059806), spinEdit8.Value, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059785), GetSpin2.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059785), spinEdit9.Value, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059717), AppHelper.GetLookUpValueText(GetLookUp3), RegistryValueKind.String)
 
             'Emails Defaults
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136830), GetTextEdit13.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136812), GetTextEdit123.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136838), GetTextEdit11.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136883), GetTextEdit102.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136830), textEdit32.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136812), textEdit33.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136838), textEdit34.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144136883), textEdit35.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142996809), txt_Mail_Subj_paymentOrders.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142981275), txt_Mail_Subj_forMovil.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142105172), chk_MessageBoxWhenChangePrice.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142105172), _checkEdit45.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142095167), txt_bodyPointed1.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142095538), txt_bodyPointed2.Text, RegistryValueKind.String)
 
@@ -206,13 +206,13 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144246947), txt_SickumSyum.Text, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481901), txt_garafHuniaTar.Text, RegistryValueKind.String)
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481906), GetTextEdit15.Text, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481906), textEdit17.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481833), GetTextEdit142.Text, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481775), GetTextEdit17.Text, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142481733), NotesMemo.Text, RegistryValueKind.String)
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144397645), GetSpin5.Value, RegistryValueKind.String)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144397645), spinEdit5.Value, RegistryValueKind.String)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143026799), QuantitySpin.Value, RegistryValueKind.String)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143066013), txtPrinterBehtmonaSdirot.Text, RegistryValueKind.String)
@@ -297,16 +297,16 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142120585), OptionCheck08.Checked, RegistryValueKind.DWord)
 
 
-            grdViewKadamiutSnim.CloseEditor()
-            If grdViewKadamiutSnim.UpdateCurrentRow() Then
-                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(grdViewKadamiutSnim, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
+            GridLayout02.CloseEditor()
+            If GridLayout02.UpdateCurrentRow() Then
+                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(GridLayout02, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142428186), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143018113), VisibleCheckBox.Checked, RegistryValueKind.DWord)
 
             'chk_viewMesAhrontChaim key
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143018432), chk_viewMesAhrontChaim.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143018432), _checkEdit50.Checked, RegistryValueKind.DWord)
 
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144889967), ActiveCheckBox.Checked, RegistryValueKind.DWord)
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143881605), AppHelper.GetLookUpValueOrNull(CategoryLookup, False), RegistryValueKind.String)
@@ -361,23 +361,23 @@ Partial Public NotInheritable Class SettingsForm6
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143212005), LogCheckBox.Checked, RegistryValueKind.DWord)
 
 
-            grdViewClientLeads.CloseEditor()
-            If grdViewClientLeads.UpdateCurrentRow() Then
+            _gridView8.CloseEditor()
+            If _gridView8.UpdateCurrentRow() Then
 
-                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(grdViewClientLeads, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
+                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(_gridView8, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143059824), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143046848), chkNtfcLeads.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143046848), _checkEdit51.Checked, RegistryValueKind.DWord)
 
-            grdViewPaymentStatuses.CloseEditor()
-            If grdViewPaymentStatuses.UpdateCurrentRow() Then
+            _gridView9.CloseEditor()
+            If _gridView9.UpdateCurrentRow() Then
 
-                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(grdViewPaymentStatuses, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
+                Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(_gridView9, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341047), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
 
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341015), ChkPaymentStatus.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144341015), _checkEdit52.Checked, RegistryValueKind.DWord)
 
             ' IsOn of the toggle switch is stored as 1 or 0, like the check boxes.
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143276952), chkPrintListoutPalleton_by_Palleton.IsOn, RegistryValueKind.DWord)
@@ -408,12 +408,12 @@ Partial Public NotInheritable Class SettingsForm6
             ' nearest whole number, with halves going to even: 2.5 gives 2 and 3.5 gives 4. A
             ' value beyond the Int64 range throws OverflowException and skips the rest of this
             ' block.
-            FormLauncher.StartTicks = Convert.ToInt64(GetSpin5.Value)
+            FormLauncher.StartTicks = Convert.ToInt64(spinEdit5.Value)
 
             ' These flags come from the same check boxes saved above, so the running program and
             ' the registry agree when both blocks succeed.
             FormLauncher.IsVisibleOnly = GetCheck2.Checked
-            FormLauncher.AllowEdit = GetCheck1.Checked
+            FormLauncher.AllowEdit = checkEdit11.Checked
 
             ' Only a lookup that passes ValidateLookUpEdit is converted; otherwise 0 is used. CInt
             ' throws if EditValue cannot be converted to Integer, which ends this block.
@@ -423,10 +423,10 @@ Partial Public NotInheritable Class SettingsForm6
                 FormLauncher.FirstRowIndex = 0
             End If
 
-            FormLauncher.ShowTotals = GetCheck4.Checked
+            FormLauncher.ShowTotals = checkEdit12.Checked
             ' CBool of a Nothing EditValue gives False, so an unset check edit turns these flags
             ' off. A value that cannot be converted to Boolean throws and ends this block.
-            FormLauncher.HasChanges = CBool(GetCheck3.EditValue)
+            FormLauncher.HasChanges = CBool(checkEdit13.EditValue)
             FormLauncher.IsBusy = CBool(OptionCheck11.EditValue)
 
             ' Same fallback as FirstRowIndex: no valid selection means a LineCount of 0.

@@ -36,7 +36,7 @@ Partial Public NotInheritable Class SettingsForm6
                 End If
             Catch
             End Try
-            DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinEdit.EditValue)
+            DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(textEdit40.EditValue)
             AppHost.AppHost.AppHost.MainBarManager.AutoSaveInRegistry = AutoSaveCheck.Checked
             AppHelper.ApplyTooltipDelay()
             GridHelper.ShowWarningNotice(String.Empty)
@@ -54,15 +54,15 @@ Partial Public NotInheritable Class SettingsForm6
     ''' editor value.
     ''' </summary>
     Private Sub SetSkinFromEditor(sender As System.Object, e As System.EventArgs)
-        DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinEdit.EditValue)
+        DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(textEdit40.EditValue)
     End Sub
 
     Private Sub ResetEditorText(sender As System.Object, e As System.EventArgs)
-        SelectedFileEdit.Text = AppHelper.BrowseForOpenFile(False, String.Empty)
+        textEdit38.Text = AppHelper.BrowseForOpenFile(False, String.Empty)
     End Sub
 
     Private Sub SetCaptionFromResource(sender As System.Object, e As System.EventArgs)
-        FolderEdit.Text = AppHelper.BrowseForFolder(CallerVerifier.GetString2(-1144055172))
+        _textEdit57.Text = AppHelper.BrowseForFolder(CallerVerifier.GetString2(-1144055172))
     End Sub
 
     Private Sub FormatEditorText(sender As System.Object, e As System.EventArgs)
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub UpdateStatusText(sender As System.Object, e As System.EventArgs)
-        UserFolderEdit.Text = AppHelper.BrowseForFolderUntilValid(MainMenuHelper.UserName)
+        _textEdit54.Text = AppHelper.BrowseForFolderUntilValid(MainMenuHelper.UserName)
     End Sub
 
     ''' <summary>
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub SaveSelectedPath(sender As System.Object, e As System.EventArgs)
         Try
-            DataAccess2.ExtraConnectionString = CStr(SelectedFileEdit.EditValue)
+            DataAccess2.ExtraConnectionString = CStr(textEdit38.EditValue)
             UpdateManager.RefreshRibbonStatus(False, True)
         Catch
         End Try
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub NormalizeHostText(sender As System.Object, e As System.EventArgs)
-        SecondFolderEdit.Text = AppHelper.BrowseForFolderUntilValid(SecondFolderEdit.Text)
+        textEdit39.Text = AppHelper.BrowseForFolderUntilValid(textEdit39.Text)
     End Sub
 
     Private Sub NormalizeUserText(sender As System.Object, e As System.EventArgs)
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub SyncEnabledState(sender As System.Object, e As System.EventArgs)
-        GetGroupBox3.Enabled = GetCheckEdit3.Checked
+        GetGroupBox3.Enabled = checkEdit10.Checked
     End Sub
 
     ''' <summary>
@@ -192,8 +192,8 @@ Partial Public NotInheritable Class SettingsForm6
     ''' they are disabled while it is checked.
     ''' </summary>
     Private Sub SyncPairEnabledState(sender As System.Object, e As System.EventArgs)
-        GetTextEdit7.Enabled = Not WindowsAuthCheck.Checked
-        PasswordEdit.Enabled = Not WindowsAuthCheck.Checked
+        GetTextEdit7.Enabled = Not checkEdit14.Checked
+        PasswordEdit.Enabled = Not checkEdit14.Checked
     End Sub
 
     ''' <summary>
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class SettingsForm6
                 ' With SQL authentication the user and password fields are included. The Windows
                 ' authentication form below leaves them out, which is why SyncPairEnabledState
                 ' disables those fields.
-                If Not WindowsAuthCheck.Checked Then
+                If Not checkEdit14.Checked Then
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144303439) & GetTextEdit52.Text & CallerVerifier.GetString2(-1144303482) & GetTextEdit62.Text & CallerVerifier.GetString2(-1144303506) & GetTextEdit7.Text & CallerVerifier.GetString2(-1144303490) & PasswordEdit.Text & CallerVerifier.GetString2(-1144028248)
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144303539) & GetTextEdit52.Text & CallerVerifier.GetString2(-1144303521) & GetTextEdit62.Text & CallerVerifier.GetString2(-1144303570)
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class SettingsForm6
             End If
             ' The extra options are appended after every branch, so they apply to the file and
             ' both server forms alike.
-            DataAccess.ControlTypeName = DataAccess.ControlTypeName & CallerVerifier.GetString2(-1144303602) & ExtraOptionsEdit.Text & CallerVerifier.GetString2(-1144028248)
+            DataAccess.ControlTypeName = DataAccess.ControlTypeName & CallerVerifier.GetString2(-1144303602) & _textEdit55.Text & CallerVerifier.GetString2(-1144028248)
             connection.ConnectionString = DataAccess.ControlTypeName
             connection.Open()
             ' Success shows for 5000 ms. Any failure while building or opening ends in the generic
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(EntriesGridView)
+                GridHelper.DeleteSelectedRows2(_gridView13)
             End If
         End If
     End Sub
@@ -290,8 +290,8 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub ToggleCustomFields(sender As System.Object, e As System.EventArgs)
         Try
-            GetGroup2.Enabled = Not GetCheck2.Checked
-            GetGroup1.Enabled = GetCheck2.Checked
+            groupControl9.Enabled = Not GetCheck2.Checked
+            groupControl10.Enabled = GetCheck2.Checked
         Catch
         End Try
     End Sub
@@ -344,10 +344,10 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub UpdateCheckCaption(sender As System.Object, e As System.EventArgs)
         Try
-            If StatusCheck.Checked Then
-                StatusCheck.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142426922))
+            If checkEdit15.Checked Then
+                checkEdit15.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142426922))
             Else
-                StatusCheck.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142468028))
+                checkEdit15.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142468028))
             End If
         Catch
         End Try
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class SettingsForm6
     Private Sub RunQueryAndShowRows(sender As System.Object, e As System.EventArgs)
         Dim ds As DataSet
         Try
-            Dim client As New SoapDataClient(ServiceAddressEdit.Text, GetTextEdit15.Text, GetTextEdit142.Text)
+            Dim client As New SoapDataClient(_textEdit56.Text, textEdit17.Text, GetTextEdit142.Text)
             If GetTextEdit17.Text.Length > 0 Then client.Endpoint(GetTextEdit17.Text)
             If NotesMemo.Text.Length > 0 Then client.RequestTemplate(NotesMemo.Text)
             ds = client.Fetch(GetTextEdit142.Text)
@@ -404,13 +404,13 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(DetailsGridView)
+                GridHelper.DeleteSelectedRows2(_gridView14)
             End If
         End If
     End Sub
 
     Private Sub FormatFolderText(sender As System.Object, e As System.EventArgs)
-        FolderTextBox.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), FolderTextBox.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
+        NameTextBox.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), NameTextBox.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
     End Sub
 
     Private Sub UpdateActiveCaption(sender As System.Object, e As System.EventArgs)
@@ -452,9 +452,9 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub UpdateImagePreview(sender As System.Object, e As System.EventArgs)
         If File.Exists(GetTextEdit172.Text) Then
-            GetPictureEdit1.Image = Drawing.Image.FromFile(GetTextEdit172.Text)
+            CodeTextBox.Image = Drawing.Image.FromFile(GetTextEdit172.Text)
         Else
-            GetPictureEdit1.Image = Nothing
+            CodeTextBox.Image = Nothing
         End If
     End Sub
 
@@ -494,14 +494,14 @@ Partial Public NotInheritable Class SettingsForm6
     End Sub
 
     Private Sub FormatAliasText(sender As System.Object, e As System.EventArgs)
-        AliasTextBox.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), AliasTextBox.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
+        InputText04.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), InputText04.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
     End Sub
 
     Private Sub ConfirmDeleteLinksOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(LinksGridView)
+                GridHelper.DeleteSelectedRows2(_gridView15)
             End If
         End If
     End Sub
@@ -510,13 +510,13 @@ Partial Public NotInheritable Class SettingsForm6
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
-                GridHelper.DeleteSelectedRows2(TagsGridView)
+                GridHelper.DeleteSelectedRows2(_gridView16)
             End If
         End If
     End Sub
 
     Private Sub ShowTextPreview(sender As System.Object, e As System.EventArgs)
-        FormLauncher.ShowTextWindow(TemplateMemo.Text, False, 890, 700, String.Empty)
+        FormLauncher.ShowTextWindow(_memoEdit3.Text, False, 890, 700, String.Empty)
     End Sub
 
     ''' <summary>

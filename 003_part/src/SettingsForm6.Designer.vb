@@ -34,28 +34,28 @@ Partial Public NotInheritable Class SettingsForm6
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.textEdit7 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit72 = New DevExpress.XtraEditors.TextEdit()
         Me.simpleButton5 = New DevExpress.XtraEditors.SimpleButton()
-        Me.checkEdit9 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheck2 = New DevExpress.XtraEditors.CheckEdit()
         Me.labelControl15 = New DevExpress.XtraEditors.LabelControl()
         Me.lookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
         Me.groupControl9 = New DevExpress.XtraEditors.GroupControl()
         Me.label11 = New Label()
-        Me.textEdit8 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit52 = New DevExpress.XtraEditors.TextEdit()
         Me.label12 = New Label()
         Me.spinEdit5 = New DevExpress.XtraEditors.SpinEdit()
         Me.checkEdit10 = New DevExpress.XtraEditors.CheckEdit()
         Me.barButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
-        Me.tabPage3 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GetTabPage2 = New DevExpress.XtraTab.XtraTabPage()
         Me.groupControl10 = New DevExpress.XtraEditors.GroupControl()
         Me.simpleButton6 = New DevExpress.XtraEditors.SimpleButton()
         Me.labelControl16 = New DevExpress.XtraEditors.LabelControl()
-        Me.memoEdit1 = New DevExpress.XtraEditors.MemoEdit()
-        Me.textEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetMemoEdit1 = New DevExpress.XtraEditors.MemoEdit()
+        Me.GetTextEdit172 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl17 = New DevExpress.XtraEditors.LabelControl()
         Me.label13 = New Label()
         Me.spinEdit6 = New DevExpress.XtraEditors.SpinEdit()
-        Me.textEdit10 = New DevExpress.XtraEditors.TextEdit()
+        Me.PasswordEdit = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl18 = New DevExpress.XtraEditors.LabelControl()
         Me.label14 = New Label()
         Me.simpleButton7 = New DevExpress.XtraEditors.SimpleButton()
@@ -63,19 +63,19 @@ Partial Public NotInheritable Class SettingsForm6
         Me.checkEdit11 = New DevExpress.XtraEditors.CheckEdit()
         Me.groupControl11 = New DevExpress.XtraEditors.GroupControl()
         Me.labelControl19 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit11 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit62 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl20 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit12 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit7 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl21 = New DevExpress.XtraEditors.LabelControl()
         Me.checkEdit12 = New DevExpress.XtraEditors.CheckEdit()
-        Me.textEdit13 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit9 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl22 = New DevExpress.XtraEditors.LabelControl()
         Me.labelControl23 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit14 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit142 = New DevExpress.XtraEditors.TextEdit()
         Me.spinEdit7 = New DevExpress.XtraEditors.SpinEdit()
         Me.simpleButton8 = New DevExpress.XtraEditors.SimpleButton()
         Me.simpleButton9 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit15 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit17 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl24 = New DevExpress.XtraEditors.LabelControl()
         Me.lookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
         Me.checkEdit13 = New DevExpress.XtraEditors.CheckEdit()
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.lookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl27 = New DevExpress.XtraEditors.LabelControl()
         Me.lookUpEdit8 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.textEdit16 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.labelControl28 = New DevExpress.XtraEditors.LabelControl()
         Me.tabPage6 = New DevExpress.XtraTab.XtraTabPage()
         Me.checkEdit15 = New DevExpress.XtraEditors.CheckEdit()
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.labelControl40 = New DevExpress.XtraEditors.LabelControl()
         Me.tabPage7 = New DevExpress.XtraTab.XtraTabPage()
         Me.gridControl1 = New DevExpress.XtraGrid.GridControl()
-        Me.gridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.grdViewGaliyaKamutMutamAvour = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.labelControl41 = New DevExpress.XtraEditors.LabelControl()
         Me.tabPage8 = New DevExpress.XtraTab.XtraTabPage()
         Me.groupControl15 = New DevExpress.XtraEditors.GroupControl()
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.checkEdit18 = New DevExpress.XtraEditors.CheckEdit()
         Me.checkEdit19 = New DevExpress.XtraEditors.CheckEdit()
         Me.labelControl43 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit10 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSearchLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.simpleButton11 = New DevExpress.XtraEditors.SimpleButton()
         Me.simpleButton12 = New DevExpress.XtraEditors.SimpleButton()
         Me.comboBox2 = New DevExpress.XtraEditors.ComboBoxEdit()
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.label18 = New System.Windows.Forms.Label()
         Me.spinEdit11 = New DevExpress.XtraEditors.SpinEdit()
         Me.label19 = New System.Windows.Forms.Label()
-        Me.lookUpEdit11 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
         Me.labelControl47 = New DevExpress.XtraEditors.LabelControl()
         Me.groupControl19 = New DevExpress.XtraEditors.GroupControl()
         Me.spinEdit12 = New DevExpress.XtraEditors.SpinEdit()
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.SearchTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.SearchLabel = New DevExpress.XtraEditors.LabelControl()
         Me.UnitLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.UnitLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp1 = New DevExpress.XtraEditors.LookUpEdit()
         Me.ConditionsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.HintLabel = New System.Windows.Forms.Label()
         Me.MinimumSpin = New DevExpress.XtraEditors.SpinEdit()
@@ -388,13 +388,13 @@ Partial Public NotInheritable Class SettingsForm6
         Me._checkEdit7 = New DevExpress.XtraEditors.CheckEdit()
         Me._groupControl8 = New DevExpress.XtraEditors.GroupControl()
         Me._labelControl5 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelControl6 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelControl7 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
         Me._labelControl8 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
         Me._checkEdit8 = New DevExpress.XtraEditors.CheckEdit()
         Me._labelControl9 = New DevExpress.XtraEditors.LabelControl()
         Me._labelControl10 = New DevExpress.XtraEditors.LabelControl()
@@ -409,7 +409,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me._labelControl73 = New DevExpress.XtraEditors.LabelControl()
         Me._simpleButton22 = New DevExpress.XtraEditors.SimpleButton()
         Me._labelControl74 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit16 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp3 = New DevExpress.XtraEditors.LookUpEdit()
         Me._textEdit49 = New DevExpress.XtraEditors.TextEdit()
         Me._labelControl75 = New DevExpress.XtraEditors.LabelControl()
         Me._textEdit50 = New DevExpress.XtraEditors.TextEdit()
@@ -559,11 +559,11 @@ Partial Public NotInheritable Class SettingsForm6
         Me._barDock3.Manager = Me._barManager1
         Me._barDock4.Dock = System.Windows.Forms.DockStyle.Top
         Me._barDock4.Manager = Me._barManager1
-        Me._tabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tabPage3, Me.tabPage4, Me.tabPage5, Me.tabPage6, Me.tabPage7, Me.tabPage8, Me.tabPage9, Me.tabPage10, Me.DetailsTabPage, Me.DetailsTab, Me._tabPage1, Me._tabPage2, Me._tabPage12, Me._tabPage13})
+        Me._tabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GetTabPage2, Me.tabPage4, Me.tabPage5, Me.tabPage6, Me.tabPage7, Me.tabPage8, Me.tabPage9, Me.tabPage10, Me.DetailsTabPage, Me.DetailsTab, Me._tabPage1, Me._tabPage2, Me._tabPage12, Me._tabPage13})
         Me._gridControl13.MainView = Me.gridView1
         Me.gridView1.GridControl = Me._gridControl13
-        Me.gridControl1.MainView = Me.gridView2
-        Me.gridView2.GridControl = Me.gridControl1
+        Me.gridControl1.MainView = Me.grdViewGaliyaKamutMutamAvour
+        Me.grdViewGaliyaKamutMutamAvour.GridControl = Me.gridControl1
         Me.ItemsGrid.MainView = Me.ItemsGridView
         Me.ItemsGridView.GridControl = Me.ItemsGrid
         Me.HistoryGrid.MainView = Me.HistoryGridView
@@ -604,45 +604,45 @@ Partial Public NotInheritable Class SettingsForm6
         Me._gridView16.GridControl = Me._gridControl12
         Me._gridControl13.MainView = Me._gridView17
         Me._gridView17.GridControl = Me._gridControl13
-        Me.textEdit7.Name = "textEdit7"
+        Me.GetTextEdit72.Name = "textEdit7"
         Me.simpleButton5.Name = "simpleButton5"
-        Me.checkEdit9.Name = "checkEdit9"
+        Me.GetCheck2.Name = "checkEdit9"
         Me.labelControl15.Name = "labelControl15"
         Me.lookUpEdit5.Name = "lookUpEdit5"
         Me.groupControl9.Name = "groupControl9"
         Me.label11.Name = "label11"
-        Me.textEdit8.Name = "textEdit8"
+        Me.GetTextEdit52.Name = "textEdit8"
         Me.label12.Name = "label12"
         Me.spinEdit5.Name = "spinEdit5"
         Me.checkEdit10.Name = "checkEdit10"
         Me.groupControl10.Name = "groupControl10"
         Me.simpleButton6.Name = "simpleButton6"
         Me.labelControl16.Name = "labelControl16"
-        Me.memoEdit1.Name = "memoEdit1"
-        Me.textEdit9.Name = "textEdit9"
+        Me.GetMemoEdit1.Name = "memoEdit1"
+        Me.GetTextEdit172.Name = "textEdit9"
         Me.labelControl17.Name = "labelControl17"
         Me.label13.Name = "label13"
         Me.spinEdit6.Name = "spinEdit6"
-        Me.textEdit10.Name = "textEdit10"
+        Me.PasswordEdit.Name = "textEdit10"
         Me.labelControl18.Name = "labelControl18"
         Me.label14.Name = "label14"
         Me.simpleButton7.Name = "simpleButton7"
         Me.checkEdit11.Name = "checkEdit11"
         Me.groupControl11.Name = "groupControl11"
         Me.labelControl19.Name = "labelControl19"
-        Me.textEdit11.Name = "textEdit11"
+        Me.GetTextEdit62.Name = "textEdit11"
         Me.labelControl20.Name = "labelControl20"
-        Me.textEdit12.Name = "textEdit12"
+        Me.GetTextEdit7.Name = "textEdit12"
         Me.labelControl21.Name = "labelControl21"
         Me.checkEdit12.Name = "checkEdit12"
-        Me.textEdit13.Name = "textEdit13"
+        Me.GetTextEdit9.Name = "textEdit13"
         Me.labelControl22.Name = "labelControl22"
         Me.labelControl23.Name = "labelControl23"
-        Me.textEdit14.Name = "textEdit14"
+        Me.GetTextEdit142.Name = "textEdit14"
         Me.spinEdit7.Name = "spinEdit7"
         Me.simpleButton8.Name = "simpleButton8"
         Me.simpleButton9.Name = "simpleButton9"
-        Me.textEdit15.Name = "textEdit15"
+        Me.GetTextEdit17.Name = "textEdit15"
         Me.labelControl24.Name = "labelControl24"
         Me.lookUpEdit6.Name = "lookUpEdit6"
         Me.checkEdit13.Name = "checkEdit13"
@@ -654,7 +654,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.lookUpEdit7.Name = "lookUpEdit7"
         Me.labelControl27.Name = "labelControl27"
         Me.lookUpEdit8.Name = "lookUpEdit8"
-        Me.textEdit16.Name = "textEdit16"
+        Me.GetTextEdit1.Name = "textEdit16"
         Me.labelControl28.Name = "labelControl28"
         Me.checkEdit15.Name = "checkEdit15"
         Me.groupControl13.Name = "groupControl13"
@@ -696,7 +696,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.checkEdit18.Name = "checkEdit18"
         Me.checkEdit19.Name = "checkEdit19"
         Me.labelControl43.Name = "labelControl43"
-        Me.lookUpEdit10.Name = "lookUpEdit10"
+        Me.GetSearchLookUpEdit1.Name = "lookUpEdit10"
         Me.simpleButton11.Name = "simpleButton11"
         Me.simpleButton12.Name = "simpleButton12"
         Me.comboBox2.Name = "comboBox2"
@@ -723,7 +723,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.label18.Name = "label18"
         Me.spinEdit11.Name = "spinEdit11"
         Me.label19.Name = "label19"
-        Me.lookUpEdit11.Name = "lookUpEdit11"
+        Me.GetLookUp2.Name = "lookUpEdit11"
         Me.labelControl47.Name = "labelControl47"
         Me.groupControl19.Name = "groupControl19"
         Me.spinEdit12.Name = "spinEdit12"
@@ -781,7 +781,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me.SearchTextBox.Name = "SearchTextBox"
         Me.SearchLabel.Name = "SearchLabel"
         Me.UnitLabel.Name = "UnitLabel"
-        Me.UnitLookup.Name = "UnitLookup"
+        Me.GetLookUp1.Name = "UnitLookup"
         Me.ConditionsGroup.Name = "ConditionsGroup"
         Me.HintLabel.Name = "HintLabel"
         Me.MinimumSpin.Name = "MinimumSpin"
@@ -912,13 +912,13 @@ Partial Public NotInheritable Class SettingsForm6
         Me._checkEdit7.Name = "_checkEdit7"
         Me._groupControl8.Name = "_groupControl8"
         Me._labelControl5.Name = "_labelControl5"
-        Me._lookUpEdit1.Name = "_lookUpEdit1"
+        Me.GetLookUpEdit1.Name = "_lookUpEdit1"
         Me._labelControl6.Name = "_labelControl6"
-        Me._lookUpEdit2.Name = "_lookUpEdit2"
+        Me.GetLookUpEdit2.Name = "_lookUpEdit2"
         Me._labelControl7.Name = "_labelControl7"
-        Me._lookUpEdit3.Name = "_lookUpEdit3"
+        Me.GetLookUpEdit4.Name = "_lookUpEdit3"
         Me._labelControl8.Name = "_labelControl8"
-        Me._lookUpEdit4.Name = "_lookUpEdit4"
+        Me.GetLookUpEdit3.Name = "_lookUpEdit4"
         Me._checkEdit8.Name = "_checkEdit8"
         Me._labelControl9.Name = "_labelControl9"
         Me._labelControl10.Name = "_labelControl10"
@@ -933,7 +933,7 @@ Partial Public NotInheritable Class SettingsForm6
         Me._labelControl73.Name = "_labelControl73"
         Me._simpleButton22.Name = "_simpleButton22"
         Me._labelControl74.Name = "_labelControl74"
-        Me._lookUpEdit16.Name = "_lookUpEdit16"
+        Me.GetLookUp3.Name = "_lookUpEdit16"
         Me._textEdit49.Name = "_textEdit49"
         Me._labelControl75.Name = "_labelControl75"
         Me._textEdit50.Name = "_textEdit50"
@@ -1068,26 +1068,26 @@ Partial Public NotInheritable Class SettingsForm6
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.textEdit7, Me.simpleButton5, Me.checkEdit9, Me.labelControl15, Me.lookUpEdit5, Me.groupControl9, _
-            Me.label11, Me.textEdit8, Me.label12, Me.spinEdit5, Me.checkEdit10, Me.groupControl10, _
-            Me.simpleButton6, Me.labelControl16, Me.memoEdit1, Me.textEdit9, Me.labelControl17, Me.label13, _
-            Me.spinEdit6, Me.textEdit10, Me.labelControl18, Me.label14, Me.simpleButton7, Me.checkEdit11, _
-            Me.groupControl11, Me.labelControl19, Me.textEdit11, Me.labelControl20, Me.textEdit12, Me.labelControl21, _
-            Me.checkEdit12, Me.textEdit13, Me.labelControl22, Me.labelControl23, Me.textEdit14, Me.spinEdit7, _
-            Me.simpleButton8, Me.simpleButton9, Me.textEdit15, Me.labelControl24, Me.lookUpEdit6, Me.checkEdit13, _
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetTextEdit72, Me.simpleButton5, Me.GetCheck2, Me.labelControl15, Me.lookUpEdit5, Me.groupControl9, _
+            Me.label11, Me.GetTextEdit52, Me.label12, Me.spinEdit5, Me.checkEdit10, Me.groupControl10, _
+            Me.simpleButton6, Me.labelControl16, Me.GetMemoEdit1, Me.GetTextEdit172, Me.labelControl17, Me.label13, _
+            Me.spinEdit6, Me.PasswordEdit, Me.labelControl18, Me.label14, Me.simpleButton7, Me.checkEdit11, _
+            Me.groupControl11, Me.labelControl19, Me.GetTextEdit62, Me.labelControl20, Me.GetTextEdit7, Me.labelControl21, _
+            Me.checkEdit12, Me.GetTextEdit9, Me.labelControl22, Me.labelControl23, Me.GetTextEdit142, Me.spinEdit7, _
+            Me.simpleButton8, Me.simpleButton9, Me.GetTextEdit17, Me.labelControl24, Me.lookUpEdit6, Me.checkEdit13, _
             Me.checkEdit14, Me.groupControl12, Me.searchLookUpEdit1, Me.labelControl25, Me.labelControl26, Me.lookUpEdit7, _
-            Me.labelControl27, Me.lookUpEdit8, Me.textEdit16, Me.labelControl28, Me.checkEdit15, Me.groupControl13, _
+            Me.labelControl27, Me.lookUpEdit8, Me.GetTextEdit1, Me.labelControl28, Me.checkEdit15, Me.groupControl13, _
             Me.labelControl29, Me.labelControl30, Me.labelControl31, Me.textEdit17, Me.textEdit18, Me.textEdit19, _
             Me.textEdit20, Me.labelControl32, Me.textEdit21, Me.labelControl33, Me.textEdit22, Me.labelControl34, _
             Me.groupControl14, Me.textEdit23, Me.pictureEdit1, Me.simpleButton10, Me.textEdit24, Me.labelControl35, _
             Me.textEdit25, Me.labelControl36, Me.textEdit26, Me.labelControl37, Me.textEdit27, Me.labelControl38, _
             Me.textEdit28, Me.labelControl39, Me.textEdit29, Me.labelControl40, Me.labelControl41, Me.groupControl15, _
             Me.labelControl42, Me.lookUpEdit9, Me.checkEdit16, Me.checkEdit17, Me.groupControl16, Me.checkEdit18, _
-            Me.checkEdit19, Me.labelControl43, Me.lookUpEdit10, Me.simpleButton11, Me.simpleButton12, Me.comboBox2, _
+            Me.checkEdit19, Me.labelControl43, Me.GetSearchLookUpEdit1, Me.simpleButton11, Me.simpleButton12, Me.comboBox2, _
             Me.labelControl44, Me.textEdit30, Me.simpleButton13, Me.checkEdit20, Me.groupControl17, Me.textEdit31, _
             Me.labelControl45, Me.checkEdit21, Me.checkEdit22, Me.checkEdit23, Me.checkEdit24, Me.label15, _
             Me.label16, Me.spinEdit8, Me.groupControl18, Me.textEdit32, Me.labelControl46, Me.spinEdit9, _
-            Me.label17, Me.spinEdit10, Me.label18, Me.spinEdit11, Me.label19, Me.lookUpEdit11, _
+            Me.label17, Me.spinEdit10, Me.label18, Me.spinEdit11, Me.label19, Me.GetLookUp2, _
             Me.labelControl47, Me.groupControl19, Me.spinEdit12, Me.label20, Me.groupControl20, Me.textEdit33, _
             Me.labelControl48, Me.textEdit34, Me.labelControl49, Me.textEdit35, Me.labelControl50, Me.textEdit36, _
             Me.labelControl51, Me.groupControl21, Me.textEdit37, Me.labelControl52, Me.textEdit38, Me.labelControl53, _
@@ -1097,7 +1097,7 @@ Partial Public NotInheritable Class SettingsForm6
             Me.BrowseButton, Me.PathLabel, Me.PathTextBox, Me.ResetButton, Me.LimitLabel, Me.LimitTextBox, _
             Me.ApplyButton, Me.VisibleCheckBox, Me.RequiredCheckBox, Me.ActiveCheckBox, Me.OwnerLabel, Me.OpenButton, _
             Me.OptionsGroup, Me.FilterLabel, Me.CategoryLookup, Me.CategoryLabel, Me.QuantitySpin, Me.StatusLabel, _
-            Me.SearchTextBox, Me.SearchLabel, Me.UnitLabel, Me.UnitLookup, Me.ConditionsGroup, Me.HintLabel, _
+            Me.SearchTextBox, Me.SearchLabel, Me.UnitLabel, Me.GetLookUp1, Me.ConditionsGroup, Me.HintLabel, _
             Me.MinimumSpin, Me.ScheduleGroup, Me.CodeTextBox, Me.CodeLabel, Me.ValueLabel, Me.MaximumSpin, _
             Me.MaximumLabel, Me.StepSpin, Me.StepLabel, Me.ModeLookup, Me.ModeLabel, Me.NoteTextBox, _
             Me.ClearButton, Me.ReadOnlyCheckBox, Me.SortLabel, Me.SortLookup, Me.AdvancedGroup, Me.SummaryLabel, _
@@ -1119,10 +1119,10 @@ Partial Public NotInheritable Class SettingsForm6
             Me._groupControl6, Me._label7, Me._spinEdit1, Me._labelControl2, Me._textEdit2, Me._simpleButton2, _
             Me._labelControl3, Me._spinEdit2, Me._label8, Me._labelControl4, Me._textEdit3, Me._simpleButton3, _
             Me._groupControl7, Me._spinEdit3, Me._label9, Me._spinEdit4, Me._label10, Me._checkEdit7, _
-            Me._groupControl8, Me._labelControl5, Me._lookUpEdit1, Me._labelControl6, Me._lookUpEdit2, Me._labelControl7, _
-            Me._lookUpEdit3, Me._labelControl8, Me._lookUpEdit4, Me._checkEdit8, Me._labelControl9, Me._labelControl10, _
+            Me._groupControl8, Me._labelControl5, Me.GetLookUpEdit1, Me._labelControl6, Me.GetLookUpEdit2, Me._labelControl7, _
+            Me.GetLookUpEdit4, Me._labelControl8, Me.GetLookUpEdit3, Me._checkEdit8, Me._labelControl9, Me._labelControl10, _
             Me._textEdit4, Me._labelControl11, Me._labelControl12, Me._textEdit5, Me._labelControl13, Me._textEdit6, _
-            Me._simpleButton4, Me._labelControl14, Me._labelControl73, Me._simpleButton22, Me._labelControl74, Me._lookUpEdit16, _
+            Me._simpleButton4, Me._labelControl14, Me._labelControl73, Me._simpleButton22, Me._labelControl74, Me.GetLookUp3, _
             Me._textEdit49, Me._labelControl75, Me._textEdit50, Me._textEdit51, Me._labelControl76, Me._textEdit52, _
             Me._simpleButton23, Me._groupControl31, Me._checkEdit34, Me._groupControl32, Me._label24, Me._spinEdit18, _
             Me._groupControl33, Me._textEdit53, Me._labelControl77, Me._simpleButton24, Me._labelControl78, Me._memoEdit3, _

@@ -110,13 +110,13 @@ Partial Public NotInheritable Class SettingsForm6
     ''' EditValue is typed as Object and can be Nothing, or DBNull when bound to data, while no row
     ''' is chosen. Test for both before converting it to a key type.
     ''' </summary>
-    Friend WithEvents _lookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelControl6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelControl7 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _labelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUpEdit3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _checkEdit8 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _labelControl9 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelControl10 As DevExpress.XtraEditors.LabelControl
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class SettingsForm6
     Friend WithEvents _labelControl73 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _simpleButton22 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _labelControl74 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _lookUpEdit16 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLookUp3 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _textEdit49 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _labelControl75 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit50 As DevExpress.XtraEditors.TextEdit

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class SettingsForm8
     Friend WithEvents OffsetLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TimeZoneGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents PasswordEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents PreviewPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents GetPreviewPicture As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents BrowseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PathEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class SettingsForm8
     Friend WithEvents SummaryLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ThemeLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ThemeLookup2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GetLanguageLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents AdvancedGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents RegionLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents OkButton As DevExpress.XtraEditors.SimpleButton
@@ -82,5 +82,5 @@ Partial Public NotInheritable Class SettingsForm8
     Friend WithEvents EffectsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SizeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ThemeLookup As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents UserEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GetTitleEdit As DevExpress.XtraEditors.TextEdit
 End Class

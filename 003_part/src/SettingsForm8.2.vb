@@ -46,8 +46,8 @@ Partial Public NotInheritable Class SettingsForm8
         Try
             ' The Tag has to be set before the bind call, because BindLookUpFromFile takes its
             ' source text from CStr(Tag) rather than from a separate argument.
-            languageLookupEdit.Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
-            GridHelper.BindLookUpFromFile(languageLookupEdit, CStr(languageLookupEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
+            languageLookup.Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
+            GridHelper.BindLookUpFromFile(languageLookup, CStr(languageLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
             themeLookup.Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
             GridHelper.BindLookUpFromFile(themeLookup, CStr(themeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
             categoryLookup.Tag = CallerVerifier.GetString2(-1142428469) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class SettingsForm8
     Private Sub LoadSettings()
         Try
             ' With the lists already bound in OnFormLoad, these selections can find their items.
-            GridHelper.SetLookUpEditValue(languageLookupEdit, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
+            GridHelper.SetLookUpEditValue(languageLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
             GridHelper.SetLookUpEditValue(themeLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390300), String.Empty)), False)
             GridHelper.SetLookUpEditValue(regionLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144231079), String.Empty)), False)
             GridHelper.SetLookUpEditValue(timeZoneLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144230953), String.Empty)), False)

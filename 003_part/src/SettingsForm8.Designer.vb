@@ -51,7 +51,7 @@ Partial Class SettingsForm8
         Me.DisplayGroup = New DevExpress.XtraEditors.GroupControl()
         Me.AutoCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.ColorCaption = New System.Windows.Forms.Label()
-        Me.ThemeLookup2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLanguageLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.ThemeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ColorsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.SummaryEdit = New DevExpress.XtraEditors.TextEdit()
@@ -116,7 +116,7 @@ Partial Class SettingsForm8
         Me.OpacityLabel = New DevExpress.XtraEditors.LabelControl()
         Me.EffectsGroup = New DevExpress.XtraEditors.GroupControl()
         Me.TitleEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.PreviewPicture = New DevExpress.XtraEditors.PictureEdit()
+        Me.GetPreviewPicture = New DevExpress.XtraEditors.PictureEdit()
         Me.BrowseButton = New DevExpress.XtraEditors.SimpleButton()
         Me.FilterEdit = New DevExpress.XtraEditors.TextEdit()
         Me.FilterLabel = New DevExpress.XtraEditors.LabelControl()
@@ -130,7 +130,7 @@ Partial Class SettingsForm8
         Me.ServerLabel = New DevExpress.XtraEditors.LabelControl()
         Me.PortEdit = New DevExpress.XtraEditors.TextEdit()
         Me.PortLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.UserEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTitleEdit = New DevExpress.XtraEditors.TextEdit()
         Me.EmailLabel = New DevExpress.XtraEditors.LabelControl()
         Me.EmailEdit = New DevExpress.XtraEditors.TextEdit()
         Me.EmailLabel2 = New DevExpress.XtraEditors.LabelControl()
@@ -153,7 +153,7 @@ Partial Class SettingsForm8
         CType(Me.DisplayGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DisplayGroup.SuspendLayout()
         CType(Me.AutoCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ThemeLookup2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetLanguageLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ColorsGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ColorsGroup.SuspendLayout()
         CType(Me.SummaryEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -195,14 +195,14 @@ Partial Class SettingsForm8
         CType(Me.EffectsGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.EffectsGroup.SuspendLayout()
         CType(Me.TitleEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PreviewPicture.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetPreviewPicture.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FilterEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FolderEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UserEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PasswordEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ServerEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PortEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.UserEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GetTitleEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.EmailEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PhoneEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NoteEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -419,7 +419,7 @@ Partial Class SettingsForm8
         '
         Me.DisplayGroup.Controls.Add(Me.AutoCheck)
         Me.DisplayGroup.Controls.Add(Me.ColorCaption)
-        Me.DisplayGroup.Controls.Add(Me.ThemeLookup2)
+        Me.DisplayGroup.Controls.Add(Me.GetLanguageLookup)
         Me.DisplayGroup.Controls.Add(Me.ThemeLabel)
         Me.DisplayGroup.Location = New System.Drawing.Point(390, 88)
         Me.DisplayGroup.Name = "DisplayGroup"
@@ -454,14 +454,14 @@ Partial Class SettingsForm8
         '
         'ThemeLookup2
         '
-        Me.ThemeLookup2.Location = New System.Drawing.Point(99, 45)
-        Me.ThemeLookup2.MenuManager = Me.ToolBarManager
-        Me.ThemeLookup2.Name = "ThemeLookup2"
-        Me.ThemeLookup2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.ThemeLookup2.Properties.DropDownRows = 10
-        Me.ThemeLookup2.Properties.NullText = ""
-        Me.ThemeLookup2.Size = New System.Drawing.Size(239, 20)
-        Me.ThemeLookup2.TabIndex = 572
+        Me.GetLanguageLookup.Location = New System.Drawing.Point(99, 45)
+        Me.GetLanguageLookup.MenuManager = Me.ToolBarManager
+        Me.GetLanguageLookup.Name = "ThemeLookup2"
+        Me.GetLanguageLookup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.GetLanguageLookup.Properties.DropDownRows = 10
+        Me.GetLanguageLookup.Properties.NullText = ""
+        Me.GetLanguageLookup.Size = New System.Drawing.Size(239, 20)
+        Me.GetLanguageLookup.TabIndex = 572
         '
         'ThemeLabel
         '
@@ -836,7 +836,7 @@ Partial Class SettingsForm8
         '
         'GeneralPage
         '
-        Me.GeneralPage.Controls.Add(Me.UserEdit2)
+        Me.GeneralPage.Controls.Add(Me.GetTitleEdit)
         Me.GeneralPage.Controls.Add(Me.EmailLabel)
         Me.GeneralPage.Controls.Add(Me.EmailEdit)
         Me.GeneralPage.Controls.Add(Me.EmailLabel2)
@@ -1182,7 +1182,7 @@ Partial Class SettingsForm8
         'EffectsGroup
         '
         Me.EffectsGroup.Controls.Add(Me.TitleEdit)
-        Me.EffectsGroup.Controls.Add(Me.PreviewPicture)
+        Me.EffectsGroup.Controls.Add(Me.GetPreviewPicture)
         Me.EffectsGroup.Controls.Add(Me.BrowseButton)
         Me.EffectsGroup.Location = New System.Drawing.Point(318, 272)
         Me.EffectsGroup.Name = "EffectsGroup"
@@ -1201,12 +1201,12 @@ Partial Class SettingsForm8
         '
         'PreviewPicture
         '
-        Me.PreviewPicture.Location = New System.Drawing.Point(378, 24)
-        Me.PreviewPicture.MenuManager = Me.ToolBarManager
-        Me.PreviewPicture.Name = "PreviewPicture"
-        Me.PreviewPicture.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
-        Me.PreviewPicture.Size = New System.Drawing.Size(113, 90)
-        Me.PreviewPicture.TabIndex = 27
+        Me.GetPreviewPicture.Location = New System.Drawing.Point(378, 24)
+        Me.GetPreviewPicture.MenuManager = Me.ToolBarManager
+        Me.GetPreviewPicture.Name = "PreviewPicture"
+        Me.GetPreviewPicture.Properties.SizeMode = DevExpress.XtraEditors.Controls.PictureSizeMode.Zoom
+        Me.GetPreviewPicture.Size = New System.Drawing.Size(113, 90)
+        Me.GetPreviewPicture.TabIndex = 27
         '
         'BrowseButton
         '
@@ -1334,13 +1334,13 @@ Partial Class SettingsForm8
         '
         'UserEdit2
         '
-        Me.UserEdit2.Location = New System.Drawing.Point(97, 350)
-        Me.UserEdit2.MenuManager = Me.ToolBarManager
-        Me.UserEdit2.Name = "UserEdit2"
-        Me.UserEdit2.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.UserEdit2.Properties.MaxLength = 50
-        Me.UserEdit2.Size = New System.Drawing.Size(215, 20)
-        Me.UserEdit2.TabIndex = 608
+        Me.GetTitleEdit.Location = New System.Drawing.Point(97, 350)
+        Me.GetTitleEdit.MenuManager = Me.ToolBarManager
+        Me.GetTitleEdit.Name = "UserEdit2"
+        Me.GetTitleEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GetTitleEdit.Properties.MaxLength = 50
+        Me.GetTitleEdit.Size = New System.Drawing.Size(215, 20)
+        Me.GetTitleEdit.TabIndex = 608
         '
         'EmailLabel
         '
@@ -1448,7 +1448,7 @@ Partial Class SettingsForm8
         Me.DisplayGroup.ResumeLayout(False)
         Me.DisplayGroup.PerformLayout()
         CType(Me.AutoCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ThemeLookup2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetLanguageLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ColorsGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ColorsGroup.ResumeLayout(False)
         Me.ColorsGroup.PerformLayout()
@@ -1496,14 +1496,14 @@ Partial Class SettingsForm8
         CType(Me.EffectsGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.EffectsGroup.ResumeLayout(False)
         CType(Me.TitleEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PreviewPicture.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetPreviewPicture.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FilterEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FolderEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.UserEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PasswordEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ServerEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PortEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.UserEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GetTitleEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EmailEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PhoneEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NoteEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
