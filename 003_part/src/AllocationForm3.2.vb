@@ -47,12 +47,12 @@ Partial Public NotInheritable Class AllocationForm3
             ServiceRegistry.SetSlot22(Me)
             FormLauncher.RestoreFormBounds(Me, 533, 544)
 
-            GetTextBox21.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetTextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
-            GetSpinBox25.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox21.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            TextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
+            SpinBox25.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
             anCurrentt = DataAccess2.GetByteByLookup(CallerVerifier.GetString2(-1142082361))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -292,16 +292,16 @@ Partial Public NotInheritable Class AllocationForm3
             If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().AccountEdit, String.Empty, False, False) Then
                 _owner = ServiceRegistry.GetSlot08().AccountEdit.Text
                 GetGrid47.DataSource = DataAccess2.FillDataTable(BuildRateFilter(), CallerVerifier.GetString2(-1144099859))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144789137))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144113049))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144212385))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144368536))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144456678))
-                GridHelper.HideGridColumn(GetGridView48, CallerVerifier.GetString2(-1144046671))
-                GridHelper.FormatNumericColumnRight(GetGridView48, CallerVerifier.GetString2(-1144149300))
-                GridHelper.FormatNumericColumnRight(GetGridView48, CallerVerifier.GetString2(-1144149295))
-                GridHelper.FormatNumericColumnRight(GetGridView48, CallerVerifier.GetString2(-1144357670))
-                GetGridView48.OptionsView.ColumnAutoWidth = True
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144789137))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144113049))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144212385))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144368536))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144456678))
+                GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144046671))
+                GridHelper.FormatNumericColumnRight(GridView48, CallerVerifier.GetString2(-1144149300))
+                GridHelper.FormatNumericColumnRight(GridView48, CallerVerifier.GetString2(-1144149295))
+                GridHelper.FormatNumericColumnRight(GridView48, CallerVerifier.GetString2(-1144357670))
+                GridView48.OptionsView.ColumnAutoWidth = True
                 LoadFocusedRow()
                 If idCursDetineri = 0 Then
                     Group43.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142729373))
@@ -310,12 +310,12 @@ Partial Public NotInheritable Class AllocationForm3
                     Group43.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().AccountEdit.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
                     Grid47.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
-                    GetGridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-                    GridHelper.FormatAlternateNumericColumn(GetGridView39, CallerVerifier.GetString2(-1144234618))
-                    GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1144795576))
-                    GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1142462952))
-                    GridHelper.FormatNumericColumnRight(GetGridView39, CallerVerifier.GetString2(-1143361819))
-                    GetGridView39.OptionsView.ColumnAutoWidth = True
+                    GridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
+                    GridHelper.FormatAlternateNumericColumn(GridView39, CallerVerifier.GetString2(-1144234618))
+                    GridHelper.FormatNumericColumnRight(GridView39, CallerVerifier.GetString2(-1144795576))
+                    GridHelper.FormatNumericColumnRight(GridView39, CallerVerifier.GetString2(-1142462952))
+                    GridHelper.FormatNumericColumnRight(GridView39, CallerVerifier.GetString2(-1143361819))
+                    GridView39.OptionsView.ColumnAutoWidth = True
                 End If
             Else
                 GetGrid47.DataSource = Nothing

@@ -19,29 +19,29 @@ Partial Class AllocationForm3
         Me.MenuItem35 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem36 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem56 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetGridView45 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridView45 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GetRateEdit = New DevExpress.XtraEditors.TextEdit()
         Me.Label07 = New DevExpress.XtraEditors.LabelControl()
         Me.Label08 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextBox21 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox21 = New DevExpress.XtraEditors.TextEdit()
         Me.TextBox04 = New DevExpress.XtraEditors.TextEdit()
         Me.Label05 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTabPage12 = New DevExpress.XtraTab.XtraTabPage()
+        Me.TabPage12 = New DevExpress.XtraTab.XtraTabPage()
         Me.Group46 = New DevExpress.XtraEditors.GroupControl()
         Me.Grid47 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu52 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.MenuItem53 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem54 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetGridView39 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridView39 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.Group37 = New DevExpress.XtraEditors.GroupControl()
         Me.Grid38 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu40 = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.MenuItem41 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuItem42 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetGridView48 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.GetTabPage02 = New DevExpress.XtraTab.XtraTabPage()
+        Me.GridView48 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.TabPage02 = New DevExpress.XtraTab.XtraTabPage()
         Me.Group28 = New DevExpress.XtraEditors.GroupControl()
-        Me.GetGrid44 = New DevExpress.XtraGrid.GridControl()
+        Me.Grid44 = New DevExpress.XtraGrid.GridControl()
         Me.GetGridView72 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.Label24 = New DevExpress.XtraEditors.LabelControl()
         Me.SpinBox25 = New DevExpress.XtraEditors.SpinEdit()
@@ -49,15 +49,15 @@ Partial Class AllocationForm3
         Me.SpinBox27 = New DevExpress.XtraEditors.SpinEdit()
         Me.Group13 = New DevExpress.XtraEditors.GroupControl()
         Me.Label14 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextBox23 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox23 = New DevExpress.XtraEditors.TextEdit()
         Me.Label16 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextBox15 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox15 = New DevExpress.XtraEditors.TextEdit()
         Me.Label18 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextBox19 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox19 = New DevExpress.XtraEditors.TextEdit()
         Me.Label20 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextBox17 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox17 = New DevExpress.XtraEditors.TextEdit()
         Me.Label22 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextBox67 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox67 = New DevExpress.XtraEditors.TextEdit()
         Me.Label10 = New DevExpress.XtraEditors.LabelControl()
         Me.TextBox11 = New DevExpress.XtraEditors.TextEdit()
         Me.TabPage57 = New DevExpress.XtraTab.XtraTabPage()
@@ -70,12 +70,12 @@ Partial Class AllocationForm3
         Me.Label64 = New DevExpress.XtraEditors.LabelControl()
         Me.Label65 = New DevExpress.XtraEditors.LabelControl()
         Me.GetCostTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.GetTextBox69 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox69 = New DevExpress.XtraEditors.TextEdit()
         Me.Label68 = New DevExpress.XtraEditors.LabelControl()
         Me.GetTextBox63 = New DevExpress.XtraEditors.TextEdit()
         Me.Button60 = New DevExpress.XtraEditors.SimpleButton()
         Me.Group70 = New DevExpress.XtraEditors.GroupControl()
-        Me.GetGrid71 = New DevExpress.XtraGrid.GridControl()
+        Me.Grid71 = New DevExpress.XtraGrid.GridControl()
         Me.RowGrid = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.DetailsTab = New DevExpress.XtraTab.XtraTabPage()
         Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
@@ -101,46 +101,46 @@ Partial Class AllocationForm3
         Me.GetGroup43.SuspendLayout()
         CType(Me.Grid32, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu34.SuspendLayout()
-        CType(Me.GetGridView45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView45, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GetRateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetTextBox21.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox21.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextBox04.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GetTabPage12.SuspendLayout()
+        Me.TabPage12.SuspendLayout()
         CType(Me.Group46, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group46.SuspendLayout()
         CType(Me.Grid47, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu52.SuspendLayout()
-        CType(Me.GetGridView39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView39, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group37, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group37.SuspendLayout()
         CType(Me.Grid38, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu40.SuspendLayout()
-        CType(Me.GetGridView48, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GetTabPage02.SuspendLayout()
+        CType(Me.GridView48, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage02.SuspendLayout()
         CType(Me.Group28, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group28.SuspendLayout()
-        CType(Me.GetGrid44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Grid44, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GetGridView72, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpinBox25.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SpinBox27.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group13, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group13.SuspendLayout()
-        CType(Me.GetTextBox23.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetTextBox15.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetTextBox19.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetTextBox17.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetTextBox67.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox23.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox15.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox19.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox17.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox67.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextBox11.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage57.SuspendLayout()
         CType(Me.Group58, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group58.SuspendLayout()
         CType(Me.TextBox63.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GetCostTextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetTextBox69.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox69.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GetTextBox63.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Group70, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Group70.SuspendLayout()
-        CType(Me.GetGrid71, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Grid71, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RowGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.DetailsTab.SuspendLayout()
         CType(Me.ValueEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -157,7 +157,7 @@ Partial Class AllocationForm3
         Me.TabControl01.SelectedTabPage = Me.GetTabPage57
         Me.TabControl01.Size = New System.Drawing.Size(525, 487)
         Me.TabControl01.TabIndex = 0
-        Me.TabControl01.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GetTabPage12, Me.GetTabPage57, Me.GetTabPage02, Me.TabPage57, Me.DetailsTab})
+        Me.TabControl01.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TabPage12, Me.GetTabPage57, Me.TabPage02, Me.TabPage57, Me.DetailsTab})
         '
         'TabPage02
         '
@@ -167,7 +167,7 @@ Partial Class AllocationForm3
         Me.GetTabPage57.Controls.Add(Me.GetRateEdit)
         Me.GetTabPage57.Controls.Add(Me.Label07)
         Me.GetTabPage57.Controls.Add(Me.Label08)
-        Me.GetTabPage57.Controls.Add(Me.GetTextBox21)
+        Me.GetTabPage57.Controls.Add(Me.TextBox21)
         Me.GetTabPage57.Controls.Add(Me.TextBox04)
         Me.GetTabPage57.Controls.Add(Me.Label05)
         Me.GetTabPage57.Name = "xtraTabPage2"
@@ -267,11 +267,11 @@ Partial Class AllocationForm3
         Me.Grid32.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid32.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.Grid32.Location = New System.Drawing.Point(2, 21)
-        Me.Grid32.MainView = Me.GetGridView45
+        Me.Grid32.MainView = Me.GridView45
         Me.Grid32.Name = "GroupControl3"
         Me.Grid32.Size = New System.Drawing.Size(509, 126)
         Me.Grid32.TabIndex = 14
-        Me.Grid32.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView45})
+        Me.Grid32.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView45})
         '
         'ContextMenu34
         '
@@ -302,27 +302,27 @@ Partial Class AllocationForm3
         '
         'GridView33
         '
-        Me.GetGridView45.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView45.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GetGridView45.Appearance.GroupRow.Options.UseFont = True
-        Me.GetGridView45.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GetGridView45.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView45.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GetGridView45.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GetGridView45.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GetGridView45.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GetGridView45.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView45.Appearance.Row.Options.UseFont = True
-        Me.GetGridView45.ColumnPanelRowHeight = 40
-        Me.GetGridView45.GridControl = Me.Grid32
-        Me.GetGridView45.Name = "GridView3"
-        Me.GetGridView45.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetGridView45.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetGridView45.OptionsBehavior.Editable = False
-        Me.GetGridView45.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GetGridView45.OptionsSelection.MultiSelect = True
-        Me.GetGridView45.OptionsView.RowAutoHeight = True
-        Me.GetGridView45.OptionsView.ShowGroupPanel = False
+        Me.GridView45.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView45.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GridView45.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView45.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView45.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView45.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView45.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView45.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView45.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView45.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView45.Appearance.Row.Options.UseFont = True
+        Me.GridView45.ColumnPanelRowHeight = 40
+        Me.GridView45.GridControl = Me.Grid32
+        Me.GridView45.Name = "GridView3"
+        Me.GridView45.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridView45.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridView45.OptionsBehavior.Editable = False
+        Me.GridView45.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GridView45.OptionsSelection.MultiSelect = True
+        Me.GridView45.OptionsView.RowAutoHeight = True
+        Me.GridView45.OptionsView.ShowGroupPanel = False
         '
         'TextBox06
         '
@@ -362,15 +362,15 @@ Partial Class AllocationForm3
         '
         'TextBox09
         '
-        Me.GetTextBox21.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.TextBox21.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetTextBox21.Location = New System.Drawing.Point(61, 5)
-        Me.GetTextBox21.Name = "If_Bot"
-        Me.GetTextBox21.Properties.Appearance.ForeColor = System.Drawing.Color.Red
-        Me.GetTextBox21.Properties.Appearance.Options.UseForeColor = True
-        Me.GetTextBox21.Properties.ReadOnly = True
-        Me.GetTextBox21.Size = New System.Drawing.Size(455, 20)
-        Me.GetTextBox21.TabIndex = 258
+        Me.TextBox21.Location = New System.Drawing.Point(61, 5)
+        Me.TextBox21.Name = "If_Bot"
+        Me.TextBox21.Properties.Appearance.ForeColor = System.Drawing.Color.Red
+        Me.TextBox21.Properties.Appearance.Options.UseForeColor = True
+        Me.TextBox21.Properties.ReadOnly = True
+        Me.TextBox21.Size = New System.Drawing.Size(455, 20)
+        Me.TextBox21.TabIndex = 258
         '
         'TextBox04
         '
@@ -399,11 +399,11 @@ Partial Class AllocationForm3
         '
         'TabPage12
         '
-        Me.GetTabPage12.Controls.Add(Me.Group46)
-        Me.GetTabPage12.Controls.Add(Me.Group37)
-        Me.GetTabPage12.Name = "XtraTabPage3"
-        Me.GetTabPage12.Size = New System.Drawing.Size(519, 459)
-        Me.GetTabPage12.Text = "RECEIVE SPAREPART"
+        Me.TabPage12.Controls.Add(Me.Group46)
+        Me.TabPage12.Controls.Add(Me.Group37)
+        Me.TabPage12.Name = "XtraTabPage3"
+        Me.TabPage12.Size = New System.Drawing.Size(519, 459)
+        Me.TabPage12.Text = "RECEIVE SPAREPART"
         '
         'Group46
         '
@@ -423,11 +423,11 @@ Partial Class AllocationForm3
         Me.Grid47.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid47.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.Grid47.Location = New System.Drawing.Point(2, 21)
-        Me.Grid47.MainView = Me.GetGridView39
+        Me.Grid47.MainView = Me.GridView39
         Me.Grid47.Name = CallerVerifier.GetString2(-1142723016)
         Me.Grid47.Size = New System.Drawing.Size(507, 204)
         Me.Grid47.TabIndex = 14
-        Me.Grid47.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView39})
+        Me.Grid47.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView39})
         '
         'ContextMenu52
         '
@@ -451,27 +451,27 @@ Partial Class AllocationForm3
         '
         'GridView48
         '
-        Me.GetGridView39.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView39.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GetGridView39.Appearance.GroupRow.Options.UseFont = True
-        Me.GetGridView39.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GetGridView39.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView39.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GetGridView39.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GetGridView39.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GetGridView39.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GetGridView39.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView39.Appearance.Row.Options.UseFont = True
-        Me.GetGridView39.ColumnPanelRowHeight = 40
-        Me.GetGridView39.GridControl = Me.Grid47
-        Me.GetGridView39.Name = CallerVerifier.GetString2(-1142723064)
-        Me.GetGridView39.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetGridView39.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetGridView39.OptionsBehavior.Editable = False
-        Me.GetGridView39.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GetGridView39.OptionsSelection.MultiSelect = True
-        Me.GetGridView39.OptionsView.RowAutoHeight = True
-        Me.GetGridView39.OptionsView.ShowGroupPanel = False
+        Me.GridView39.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView39.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GridView39.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView39.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView39.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView39.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView39.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView39.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView39.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView39.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView39.Appearance.Row.Options.UseFont = True
+        Me.GridView39.ColumnPanelRowHeight = 40
+        Me.GridView39.GridControl = Me.Grid47
+        Me.GridView39.Name = CallerVerifier.GetString2(-1142723064)
+        Me.GridView39.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridView39.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridView39.OptionsBehavior.Editable = False
+        Me.GridView39.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GridView39.OptionsSelection.MultiSelect = True
+        Me.GridView39.OptionsView.RowAutoHeight = True
+        Me.GridView39.OptionsView.ShowGroupPanel = False
         '
         'Group37
         '
@@ -490,11 +490,11 @@ Partial Class AllocationForm3
         Me.Grid38.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid38.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.Grid38.Location = New System.Drawing.Point(2, 21)
-        Me.Grid38.MainView = Me.GetGridView48
+        Me.Grid38.MainView = Me.GridView48
         Me.Grid38.Name = "GridControl2"
         Me.Grid38.Size = New System.Drawing.Size(509, 180)
         Me.Grid38.TabIndex = 14
-        Me.Grid38.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView48})
+        Me.Grid38.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView48})
         '
         'ContextMenu40
         '
@@ -518,48 +518,48 @@ Partial Class AllocationForm3
         '
         'GridView39
         '
-        Me.GetGridView48.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView48.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GetGridView48.Appearance.GroupRow.Options.UseFont = True
-        Me.GetGridView48.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GetGridView48.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView48.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GetGridView48.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GetGridView48.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GetGridView48.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GetGridView48.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetGridView48.Appearance.Row.Options.UseFont = True
-        Me.GetGridView48.ColumnPanelRowHeight = 40
-        Me.GetGridView48.GridControl = Me.Grid38
-        Me.GetGridView48.Name = "GridView4"
-        Me.GetGridView48.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetGridView48.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetGridView48.OptionsBehavior.Editable = False
-        Me.GetGridView48.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GetGridView48.OptionsSelection.MultiSelect = True
-        Me.GetGridView48.OptionsView.RowAutoHeight = True
-        Me.GetGridView48.OptionsView.ShowGroupPanel = False
+        Me.GridView48.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView48.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GridView48.Appearance.GroupRow.Options.UseFont = True
+        Me.GridView48.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView48.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView48.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView48.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView48.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView48.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView48.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridView48.Appearance.Row.Options.UseFont = True
+        Me.GridView48.ColumnPanelRowHeight = 40
+        Me.GridView48.GridControl = Me.Grid38
+        Me.GridView48.Name = "GridView4"
+        Me.GridView48.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridView48.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridView48.OptionsBehavior.Editable = False
+        Me.GridView48.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GridView48.OptionsSelection.MultiSelect = True
+        Me.GridView48.OptionsView.RowAutoHeight = True
+        Me.GridView48.OptionsView.ShowGroupPanel = False
         '
         'TabPage03
         '
-        Me.GetTabPage02.Controls.Add(Me.Group28)
-        Me.GetTabPage02.Controls.Add(Me.Label24)
-        Me.GetTabPage02.Controls.Add(Me.SpinBox25)
-        Me.GetTabPage02.Controls.Add(Me.Label26)
-        Me.GetTabPage02.Controls.Add(Me.SpinBox27)
-        Me.GetTabPage02.Controls.Add(Me.Group13)
-        Me.GetTabPage02.Controls.Add(Me.Label10)
-        Me.GetTabPage02.Controls.Add(Me.TextBox11)
-        Me.GetTabPage02.Name = "xtraTabPage4"
-        Me.GetTabPage02.Size = New System.Drawing.Size(519, 459)
-        Me.GetTabPage02.Text = "DB RETURN BO"
+        Me.TabPage02.Controls.Add(Me.Group28)
+        Me.TabPage02.Controls.Add(Me.Label24)
+        Me.TabPage02.Controls.Add(Me.SpinBox25)
+        Me.TabPage02.Controls.Add(Me.Label26)
+        Me.TabPage02.Controls.Add(Me.SpinBox27)
+        Me.TabPage02.Controls.Add(Me.Group13)
+        Me.TabPage02.Controls.Add(Me.Label10)
+        Me.TabPage02.Controls.Add(Me.TextBox11)
+        Me.TabPage02.Name = "xtraTabPage4"
+        Me.TabPage02.Size = New System.Drawing.Size(519, 459)
+        Me.TabPage02.Text = "DB RETURN BO"
         '
         'Group28
         '
         Me.Group28.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Group28.Controls.Add(Me.GetGrid44)
+        Me.Group28.Controls.Add(Me.Grid44)
         Me.Group28.Location = New System.Drawing.Point(3, 186)
         Me.Group28.Name = "GroupControl11"
         Me.Group28.Size = New System.Drawing.Size(513, 270)
@@ -568,14 +568,14 @@ Partial Class AllocationForm3
         '
         'Grid29
         '
-        Me.GetGrid44.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetGrid44.EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.GetGrid44.Location = New System.Drawing.Point(2, 21)
-        Me.GetGrid44.MainView = Me.GetGridView72
-        Me.GetGrid44.Name = "GridControl7"
-        Me.GetGrid44.Size = New System.Drawing.Size(509, 247)
-        Me.GetGrid44.TabIndex = 14
-        Me.GetGrid44.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView72})
+        Me.Grid44.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Grid44.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.Grid44.Location = New System.Drawing.Point(2, 21)
+        Me.Grid44.MainView = Me.GetGridView72
+        Me.Grid44.Name = "GridControl7"
+        Me.Grid44.Size = New System.Drawing.Size(509, 247)
+        Me.Grid44.TabIndex = 14
+        Me.Grid44.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetGridView72})
         '
         'GridView30
         '
@@ -591,7 +591,7 @@ Partial Class AllocationForm3
         Me.GetGridView72.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.GetGridView72.Appearance.Row.Options.UseFont = True
         Me.GetGridView72.ColumnPanelRowHeight = 40
-        Me.GetGridView72.GridControl = Me.GetGrid44
+        Me.GetGridView72.GridControl = Me.Grid44
         Me.GetGridView72.Name = "GridView8"
         Me.GetGridView72.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.GetGridView72.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
@@ -657,15 +657,15 @@ Partial Class AllocationForm3
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Group13.CaptionImage = ImageResources.GetBitmap0062()
         Me.Group13.Controls.Add(Me.Label14)
-        Me.Group13.Controls.Add(Me.GetTextBox23)
+        Me.Group13.Controls.Add(Me.TextBox23)
         Me.Group13.Controls.Add(Me.Label16)
-        Me.Group13.Controls.Add(Me.GetTextBox15)
+        Me.Group13.Controls.Add(Me.TextBox15)
         Me.Group13.Controls.Add(Me.Label18)
-        Me.Group13.Controls.Add(Me.GetTextBox19)
+        Me.Group13.Controls.Add(Me.TextBox19)
         Me.Group13.Controls.Add(Me.Label20)
-        Me.Group13.Controls.Add(Me.GetTextBox17)
+        Me.Group13.Controls.Add(Me.TextBox17)
         Me.Group13.Controls.Add(Me.Label22)
-        Me.Group13.Controls.Add(Me.GetTextBox67)
+        Me.Group13.Controls.Add(Me.TextBox67)
         Me.Group13.Location = New System.Drawing.Point(3, 101)
         Me.Group13.Name = CallerVerifier.GetString2(-1144004115)
         Me.Group13.Size = New System.Drawing.Size(511, 79)
@@ -686,23 +686,23 @@ Partial Class AllocationForm3
         '
         'TextBox15
         '
-        Me.GetTextBox23.EditValue = "09-09-1999"
-        Me.GetTextBox23.Location = New System.Drawing.Point(151, 51)
-        Me.GetTextBox23.Name = "CmbAvailableReason"
-        Me.GetTextBox23.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetTextBox23.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetTextBox23.Properties.Appearance.Options.UseFont = True
-        Me.GetTextBox23.Properties.Appearance.Options.UseTextOptions = True
-        Me.GetTextBox23.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.GetTextBox23.Properties.Mask.BeepOnError = True
-        Me.GetTextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.GetTextBox23.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.GetTextBox23.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.GetTextBox23.Properties.NullText = "00:00:00"
-        Me.GetTextBox23.Properties.ReadOnly = True
-        Me.GetTextBox23.Properties.ValidateOnEnterKey = True
-        Me.GetTextBox23.Size = New System.Drawing.Size(73, 20)
-        Me.GetTextBox23.TabIndex = 96
+        Me.TextBox23.EditValue = "09-09-1999"
+        Me.TextBox23.Location = New System.Drawing.Point(151, 51)
+        Me.TextBox23.Name = "CmbAvailableReason"
+        Me.TextBox23.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextBox23.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.TextBox23.Properties.Appearance.Options.UseFont = True
+        Me.TextBox23.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextBox23.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.TextBox23.Properties.Mask.BeepOnError = True
+        Me.TextBox23.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.TextBox23.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.TextBox23.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.TextBox23.Properties.NullText = "00:00:00"
+        Me.TextBox23.Properties.ReadOnly = True
+        Me.TextBox23.Properties.ValidateOnEnterKey = True
+        Me.TextBox23.Size = New System.Drawing.Size(73, 20)
+        Me.TextBox23.TabIndex = 96
         '
         'Label16
         '
@@ -718,23 +718,23 @@ Partial Class AllocationForm3
         '
         'TextBox17
         '
-        Me.GetTextBox15.EditValue = CallerVerifier.GetString2(-1144492559)
-        Me.GetTextBox15.Location = New System.Drawing.Point(297, 51)
-        Me.GetTextBox15.Name = "ComboBox1"
-        Me.GetTextBox15.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetTextBox15.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetTextBox15.Properties.Appearance.Options.UseFont = True
-        Me.GetTextBox15.Properties.Appearance.Options.UseTextOptions = True
-        Me.GetTextBox15.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.GetTextBox15.Properties.Mask.BeepOnError = True
-        Me.GetTextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.GetTextBox15.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.GetTextBox15.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.GetTextBox15.Properties.NullText = "00:00:00"
-        Me.GetTextBox15.Properties.ReadOnly = True
-        Me.GetTextBox15.Properties.ValidateOnEnterKey = True
-        Me.GetTextBox15.Size = New System.Drawing.Size(73, 20)
-        Me.GetTextBox15.TabIndex = 94
+        Me.TextBox15.EditValue = CallerVerifier.GetString2(-1144492559)
+        Me.TextBox15.Location = New System.Drawing.Point(297, 51)
+        Me.TextBox15.Name = "ComboBox1"
+        Me.TextBox15.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextBox15.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.TextBox15.Properties.Appearance.Options.UseFont = True
+        Me.TextBox15.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextBox15.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.TextBox15.Properties.Mask.BeepOnError = True
+        Me.TextBox15.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.TextBox15.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.TextBox15.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.TextBox15.Properties.NullText = "00:00:00"
+        Me.TextBox15.Properties.ReadOnly = True
+        Me.TextBox15.Properties.ValidateOnEnterKey = True
+        Me.TextBox15.Size = New System.Drawing.Size(73, 20)
+        Me.TextBox15.TabIndex = 94
         '
         'Label18
         '
@@ -750,23 +750,23 @@ Partial Class AllocationForm3
         '
         'TextBox19
         '
-        Me.GetTextBox19.EditValue = "09-09-1999"
-        Me.GetTextBox19.Location = New System.Drawing.Point(224, 51)
-        Me.GetTextBox19.Name = "txtSn"
-        Me.GetTextBox19.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetTextBox19.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetTextBox19.Properties.Appearance.Options.UseFont = True
-        Me.GetTextBox19.Properties.Appearance.Options.UseTextOptions = True
-        Me.GetTextBox19.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.GetTextBox19.Properties.Mask.BeepOnError = True
-        Me.GetTextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.GetTextBox19.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.GetTextBox19.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.GetTextBox19.Properties.NullText = "00:00:00"
-        Me.GetTextBox19.Properties.ReadOnly = True
-        Me.GetTextBox19.Properties.ValidateOnEnterKey = True
-        Me.GetTextBox19.Size = New System.Drawing.Size(73, 20)
-        Me.GetTextBox19.TabIndex = 92
+        Me.TextBox19.EditValue = "09-09-1999"
+        Me.TextBox19.Location = New System.Drawing.Point(224, 51)
+        Me.TextBox19.Name = "txtSn"
+        Me.TextBox19.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextBox19.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.TextBox19.Properties.Appearance.Options.UseFont = True
+        Me.TextBox19.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextBox19.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.TextBox19.Properties.Mask.BeepOnError = True
+        Me.TextBox19.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.TextBox19.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.TextBox19.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.TextBox19.Properties.NullText = "00:00:00"
+        Me.TextBox19.Properties.ReadOnly = True
+        Me.TextBox19.Properties.ValidateOnEnterKey = True
+        Me.TextBox19.Size = New System.Drawing.Size(73, 20)
+        Me.TextBox19.TabIndex = 92
         '
         'Label20
         '
@@ -782,23 +782,23 @@ Partial Class AllocationForm3
         '
         'TextBox21
         '
-        Me.GetTextBox17.EditValue = "09-09-1999"
-        Me.GetTextBox17.Location = New System.Drawing.Point(5, 51)
-        Me.GetTextBox17.Name = "ComboBox2"
-        Me.GetTextBox17.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetTextBox17.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetTextBox17.Properties.Appearance.Options.UseFont = True
-        Me.GetTextBox17.Properties.Appearance.Options.UseTextOptions = True
-        Me.GetTextBox17.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.GetTextBox17.Properties.Mask.BeepOnError = True
-        Me.GetTextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.GetTextBox17.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.GetTextBox17.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.GetTextBox17.Properties.NullText = "00:00:00"
-        Me.GetTextBox17.Properties.ReadOnly = True
-        Me.GetTextBox17.Properties.ValidateOnEnterKey = True
-        Me.GetTextBox17.Size = New System.Drawing.Size(73, 20)
-        Me.GetTextBox17.TabIndex = 90
+        Me.TextBox17.EditValue = "09-09-1999"
+        Me.TextBox17.Location = New System.Drawing.Point(5, 51)
+        Me.TextBox17.Name = "ComboBox2"
+        Me.TextBox17.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextBox17.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.TextBox17.Properties.Appearance.Options.UseFont = True
+        Me.TextBox17.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextBox17.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.TextBox17.Properties.Mask.BeepOnError = True
+        Me.TextBox17.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.TextBox17.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.TextBox17.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.TextBox17.Properties.NullText = "00:00:00"
+        Me.TextBox17.Properties.ReadOnly = True
+        Me.TextBox17.Properties.ValidateOnEnterKey = True
+        Me.TextBox17.Size = New System.Drawing.Size(73, 20)
+        Me.TextBox17.TabIndex = 90
         '
         'Label22
         '
@@ -814,23 +814,23 @@ Partial Class AllocationForm3
         '
         'TextBox23
         '
-        Me.GetTextBox67.EditValue = "09-09-1999"
-        Me.GetTextBox67.Location = New System.Drawing.Point(78, 51)
-        Me.GetTextBox67.Name = "txtst"
-        Me.GetTextBox67.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetTextBox67.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetTextBox67.Properties.Appearance.Options.UseFont = True
-        Me.GetTextBox67.Properties.Appearance.Options.UseTextOptions = True
-        Me.GetTextBox67.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.GetTextBox67.Properties.Mask.BeepOnError = True
-        Me.GetTextBox67.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
-        Me.GetTextBox67.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.GetTextBox67.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.GetTextBox67.Properties.NullText = "00:00:00"
-        Me.GetTextBox67.Properties.ReadOnly = True
-        Me.GetTextBox67.Properties.ValidateOnEnterKey = True
-        Me.GetTextBox67.Size = New System.Drawing.Size(73, 20)
-        Me.GetTextBox67.TabIndex = 88
+        Me.TextBox67.EditValue = "09-09-1999"
+        Me.TextBox67.Location = New System.Drawing.Point(78, 51)
+        Me.TextBox67.Name = "txtst"
+        Me.TextBox67.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextBox67.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.TextBox67.Properties.Appearance.Options.UseFont = True
+        Me.TextBox67.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextBox67.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.TextBox67.Properties.Mask.BeepOnError = True
+        Me.TextBox67.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144339293)
+        Me.TextBox67.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.TextBox67.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.TextBox67.Properties.NullText = "00:00:00"
+        Me.TextBox67.Properties.ReadOnly = True
+        Me.TextBox67.Properties.ValidateOnEnterKey = True
+        Me.TextBox67.Size = New System.Drawing.Size(73, 20)
+        Me.TextBox67.TabIndex = 88
         '
         'Label10
         '
@@ -883,7 +883,7 @@ Partial Class AllocationForm3
         Me.Group58.Controls.Add(Me.Label64)
         Me.Group58.Controls.Add(Me.Label65)
         Me.Group58.Controls.Add(Me.GetCostTextBox)
-        Me.Group58.Controls.Add(Me.GetTextBox69)
+        Me.Group58.Controls.Add(Me.TextBox69)
         Me.Group58.Controls.Add(Me.Label68)
         Me.Group58.Controls.Add(Me.GetTextBox63)
         Me.Group58.Location = New System.Drawing.Point(5, 374)
@@ -981,24 +981,24 @@ Partial Class AllocationForm3
         '
         'TextBox67
         '
-        Me.GetTextBox69.EditValue = "09-09-1999"
-        Me.GetTextBox69.Location = New System.Drawing.Point(156, 40)
-        Me.GetTextBox69.Name = "NUD_SDG"
-        Me.GetTextBox69.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetTextBox69.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetTextBox69.Properties.Appearance.Options.UseFont = True
-        Me.GetTextBox69.Properties.Appearance.Options.UseTextOptions = True
-        Me.GetTextBox69.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.GetTextBox69.Properties.Mask.BeepOnError = True
-        Me.GetTextBox69.Properties.Mask.EditMask = CallerVerifier.GetString2(-1142987509)
-        Me.GetTextBox69.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
-        Me.GetTextBox69.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.GetTextBox69.Properties.NullText = "00:00:00"
-        Me.GetTextBox69.Properties.ReadOnly = True
-        Me.GetTextBox69.Properties.ValidateOnEnterKey = True
-        Me.GetTextBox69.Size = New System.Drawing.Size(65, 20)
-        Me.GetTextBox69.TabIndex = 334
-        Me.GetTextBox69.TabStop = False
+        Me.TextBox69.EditValue = "09-09-1999"
+        Me.TextBox69.Location = New System.Drawing.Point(156, 40)
+        Me.TextBox69.Name = "NUD_SDG"
+        Me.TextBox69.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.TextBox69.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.TextBox69.Properties.Appearance.Options.UseFont = True
+        Me.TextBox69.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextBox69.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+        Me.TextBox69.Properties.Mask.BeepOnError = True
+        Me.TextBox69.Properties.Mask.EditMask = CallerVerifier.GetString2(-1142987509)
+        Me.TextBox69.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.TextBox69.Properties.Mask.UseMaskAsDisplayFormat = True
+        Me.TextBox69.Properties.NullText = "00:00:00"
+        Me.TextBox69.Properties.ReadOnly = True
+        Me.TextBox69.Properties.ValidateOnEnterKey = True
+        Me.TextBox69.Size = New System.Drawing.Size(65, 20)
+        Me.TextBox69.TabIndex = 334
+        Me.TextBox69.TabStop = False
         '
         'Label68
         '
@@ -1045,7 +1045,7 @@ Partial Class AllocationForm3
         '
         Me.Group70.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Group70.Controls.Add(Me.GetGrid71)
+        Me.Group70.Controls.Add(Me.Grid71)
         Me.Group70.Location = New System.Drawing.Point(3, 3)
         Me.Group70.Name = CallerVerifier.GetString2(-1144249046)
         Me.Group70.Size = New System.Drawing.Size(513, 365)
@@ -1054,14 +1054,14 @@ Partial Class AllocationForm3
         '
         'Grid71
         '
-        Me.GetGrid71.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetGrid71.EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.GetGrid71.Location = New System.Drawing.Point(2, 21)
-        Me.GetGrid71.MainView = Me.RowGrid
-        Me.GetGrid71.Name = CallerVerifier.GetString2(-1142722323)
-        Me.GetGrid71.Size = New System.Drawing.Size(509, 342)
-        Me.GetGrid71.TabIndex = 14
-        Me.GetGrid71.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.RowGrid})
+        Me.Grid71.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Grid71.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.Grid71.Location = New System.Drawing.Point(2, 21)
+        Me.Grid71.MainView = Me.RowGrid
+        Me.Grid71.Name = CallerVerifier.GetString2(-1142722323)
+        Me.Grid71.Size = New System.Drawing.Size(509, 342)
+        Me.Grid71.TabIndex = 14
+        Me.Grid71.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.RowGrid})
         '
         'RowGrid
         '
@@ -1077,7 +1077,7 @@ Partial Class AllocationForm3
         Me.RowGrid.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
         Me.RowGrid.Appearance.Row.Options.UseFont = True
         Me.RowGrid.ColumnPanelRowHeight = 40
-        Me.RowGrid.GridControl = Me.GetGrid71
+        Me.RowGrid.GridControl = Me.Grid71
         Me.RowGrid.Name = CallerVerifier.GetString2(-1142722307)
         Me.RowGrid.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.RowGrid.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
@@ -1254,36 +1254,36 @@ Partial Class AllocationForm3
         Me.GetGroup43.ResumeLayout(False)
         CType(Me.Grid32, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu34.ResumeLayout(False)
-        CType(Me.GetGridView45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView45, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetRateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetTextBox21.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox21.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextBox04.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GetTabPage12.ResumeLayout(False)
+        Me.TabPage12.ResumeLayout(False)
         CType(Me.Group46, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group46.ResumeLayout(False)
         CType(Me.Grid47, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu52.ResumeLayout(False)
-        CType(Me.GetGridView39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView39, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group37, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group37.ResumeLayout(False)
         CType(Me.Grid38, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu40.ResumeLayout(False)
-        CType(Me.GetGridView48, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GetTabPage02.ResumeLayout(False)
-        Me.GetTabPage02.PerformLayout()
+        CType(Me.GridView48, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage02.ResumeLayout(False)
+        Me.TabPage02.PerformLayout()
         CType(Me.Group28, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group28.ResumeLayout(False)
-        CType(Me.GetGrid44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Grid44, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetGridView72, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpinBox25.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SpinBox27.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group13, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group13.ResumeLayout(False)
-        CType(Me.GetTextBox23.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetTextBox15.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetTextBox19.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetTextBox17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetTextBox67.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox23.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox15.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox19.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox67.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TextBox11.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPage57.ResumeLayout(False)
         CType(Me.Group58, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1291,11 +1291,11 @@ Partial Class AllocationForm3
         Me.Group58.PerformLayout()
         CType(Me.TextBox63.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetCostTextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetTextBox69.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox69.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GetTextBox63.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Group70, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group70.ResumeLayout(False)
-        CType(Me.GetGrid71, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Grid71, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RowGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.DetailsTab.ResumeLayout(False)
         Me.DetailsTab.PerformLayout()

@@ -10,26 +10,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate("Apakah Anda yakin untuk Finalize Sisa berdasarkan Status ini?"), TranslationModule.Translate("Konfirmasi"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = SelectedItems.Length
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("lGI PTRx" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
 
             End If
         Catch ex As Exception
@@ -52,14 +52,14 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim i As Integer
                 Dim ListIP As New List(Of String)
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = SelectedItems.Length
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 Dim sql, filter As String
-                If footerWrapCheck.Checked Then filter = "" Else filter = ""
+                If CheckK.Checked Then filter = "" Else filter = ""
                 sql = "" & filter & ""
                 LookupTable = DataAccess2.FillDataTable(sql, "")
                 LookupTable.PrimaryKey = New DataColumn() {LookupTable.Columns("")}
@@ -67,23 +67,23 @@ Partial Public NotInheritable Class BatchProcessForm3
                 Dim rate, newRate As Decimal
                 Dim prefix As String = ""
                 For i = 0 To SelectedItems.Length - 1
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     Me.Refresh()
                     rate = SqlClauseBuilder.FindDecimalValue(LookupTable, "", CInt(SelectedItems(i)))
-                    newRate = CDec(Math.Round(rate + rate * SearchText.EditValue / 100, Convert.ToInt32(_optionsSpinTwo.EditValue)))
-                    sql = CStr(prefix & SelectedItems(i) & "" & GetRegionLookUp.EditValue & "" & TimeoutSpin.EditValue & "" & AppHelper.NormalizeDecimalPoint(CStr(newRate)) & "" & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & AppHelper.FormatQuotedDate(StartDateEdit.Text) & "')")
+                    newRate = CDec(Math.Round(rate + rate * SearchText.EditValue / 100, Convert.ToInt32(PageSpin.EditValue)))
+                    sql = CStr(prefix & SelectedItems(i) & "" & RegionLookUp.EditValue & "" & LimitSpin.EditValue & "" & AppHelper.NormalizeDecimalPoint(CStr(newRate)) & "" & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & AppHelper.FormatQuotedDate(StartDateEdit.Text) & "')")
                     ListIP.Add(sql)
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -91,11 +91,11 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub RefreshGridData(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(_endDateLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
+        UpdateDayCountLabel(FilterLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
     End Sub
 
     Private Sub ReloadGridData(sender As Object, e As EventArgs)
-        UpdateDayCountLabel(_endDateLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
+        UpdateDayCountLabel(FilterLabel, EndDateEdit.DateTime, StartDateEdit.DateTime)
     End Sub
 
     Private Sub OpenPreviewWindow(sender As Object, e As EventArgs)
@@ -109,26 +109,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = SelectedItems.Length
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -140,26 +140,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = SelectedItems.Length
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -171,26 +171,26 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Dim ListIP As New List(Of String)
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = SelectedItems.Length
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = SelectedItems.Length
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 For i As Integer = 0 To SelectedItems.Length - 1
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     ListIP.Add("" & SelectedItems(i) & "')")
                 Next
                 If ListIP.Count > 0 Then
-                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, GetProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
+                    DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -207,11 +207,11 @@ Partial Public NotInheritable Class BatchProcessForm3
             If XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 fileTable = DataAccess2.FillDataTable("" & DataAccess.BuildQualifiedPath("", "") & "" & ContextName & "')", "")
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = fileTable.Rows.Count
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = fileTable.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 filePath = String.Empty
                 extension = String.Empty
@@ -222,8 +222,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
 
                 For Each row As DataRow In fileTable.Rows
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If File.Exists(CStr(row(""))) Then
                         filePath = CStr(row(""))
@@ -247,10 +247,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(""), renamedCount), 5000)
             End If
         Catch ex As Exception
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class BatchProcessForm3
                 DataAccess.ControlTypeName = "" & DataAccess.BuildQualifiedPath("", "") & "" & ContextName & "')"
                 fileTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "")
 
-                GetProgressBar.Properties.Step = 1
-                GetProgressBar.Properties.PercentView = True
-                GetProgressBar.Properties.Maximum = fileTable.Rows.Count
-                GetProgressBar.Properties.Minimum = 0
-                GetProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = True
+                ProgressBar.Properties.Maximum = fileTable.Rows.Count
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
                 filePath = String.Empty
                 extension = String.Empty
@@ -284,8 +284,8 @@ Partial Public NotInheritable Class BatchProcessForm3
                 GridHelper.BindNoteColumn(ReportGrid, ReportGridView, False)
 
                 For Each row As DataRow In fileTable.Rows
-                    GetProgressBar.PerformStep()
-                    GetProgressBar.Update()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
                     Application.DoEvents()
                     If File.Exists(CStr(row(""))) Then
                         filePath = CStr(row(""))
@@ -309,10 +309,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
 
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = True
-                ServiceRegistry.GetSlot67().RefreshItemClick(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().subCallReloadFinalizeSisaCostumDivisionStatus(ContextName)
-                ServiceRegistry.GetSlot67().bCallFromSisaCostumStok = False
+                ServiceRegistry.GetSlot67().isModified = True
+                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
+                ServiceRegistry.GetSlot67().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(""), renamedCount), 5000)
             End If
         Catch ex As Exception
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Sub
 
     Private Sub ShowStatusNotice(sender As Object, e As EventArgs)
-        GridHelper.ExportGridToFile(ReportGridView, GetProgressBar, Nothing, False, String.Empty, False)
+        GridHelper.ExportGridToFile(ReportGridView, ProgressBar, Nothing, False, String.Empty, False)
     End Sub
 
     Private Sub DrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)

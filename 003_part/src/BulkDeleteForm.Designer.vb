@@ -134,7 +134,7 @@ Partial Class BulkDeleteForm
         Me.RefreshButton = New DevExpress.XtraEditors.SimpleButton()
         Me.DateLabel = New DevExpress.XtraEditors.LabelControl()
         Me.OpenButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.SourceLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DateLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.ClearFilterButton = New DevExpress.XtraEditors.SimpleButton()
         Me.TypeLookup = New DevExpress.XtraEditors.LookUpEdit()
         Me.TypeLabel = New DevExpress.XtraEditors.LabelControl()
@@ -247,7 +247,7 @@ Partial Class BulkDeleteForm
         CType(Me.FilterGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.FilterGroup.SuspendLayout()
         CType(Me.BarcodeLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SourceLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DateLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TypeLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegionLookup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -498,7 +498,7 @@ Partial Class BulkDeleteForm
         Me.FilterGroup.Controls.Add(Me.RefreshButton)
         Me.FilterGroup.Controls.Add(Me.DateLabel)
         Me.FilterGroup.Controls.Add(Me.OpenButton)
-        Me.FilterGroup.Controls.Add(Me.SourceLookup)
+        Me.FilterGroup.Controls.Add(Me.DateLookup)
         Me.FilterGroup.Controls.Add(Me.ClearFilterButton)
         Me.FilterGroup.Controls.Add(Me.TypeLookup)
         Me.FilterGroup.Controls.Add(Me.TypeLabel)
@@ -634,18 +634,18 @@ Partial Class BulkDeleteForm
         '
         'DateLookup
         '
-        Me.SourceLookup.Location = New System.Drawing.Point(137, 162)
-        Me.SourceLookup.Name = CallerVerifier.GetString2(-1144228118)
-        Me.SourceLookup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.SourceLookup.Properties.NullText = ""
-        Me.SourceLookup.Size = New System.Drawing.Size(226, 20)
+        Me.DateLookup.Location = New System.Drawing.Point(137, 162)
+        Me.DateLookup.Name = CallerVerifier.GetString2(-1144228118)
+        Me.DateLookup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.DateLookup.Properties.NullText = ""
+        Me.DateLookup.Size = New System.Drawing.Size(226, 20)
         ToolTipTitleItem10.Text = CallerVerifier.GetString2(-1144102597)
         ToolTipItem10.LeftIndent = 6
         ToolTipItem10.Text = CallerVerifier.GetString2(-1144228103)
         SuperToolTip10.Items.Add(ToolTipTitleItem10)
         SuperToolTip10.Items.Add(ToolTipItem10)
-        Me.SourceLookup.SuperTip = SuperToolTip10
-        Me.SourceLookup.TabIndex = 561
+        Me.DateLookup.SuperTip = SuperToolTip10
+        Me.DateLookup.TabIndex = 561
         '
         'ClearFilterButton
         '
@@ -1838,7 +1838,7 @@ Partial Class BulkDeleteForm
         Me.FilterGroup.ResumeLayout(False)
         Me.FilterGroup.PerformLayout()
         CType(Me.BarcodeLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SourceLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DateLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TypeLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatusLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegionLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1905,6 +1905,34 @@ Partial Class BulkDeleteForm
         CType(Me.TemplateLookup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.SourceLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ContactLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ListLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.VendorLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GroupLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ProviderLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ResponsibleLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.MonthLookup = New DevExpress.XtraEditors.LookUpEdit()
+        Me.xLgn = New DevExpress.XtraEditors.TextEdit()
+        Me.xTyp = New DevExpress.XtraEditors.TextEdit()
+        Me.xTin = New DevExpress.XtraEditors.TextEdit()
+        Me.CpvText = New DevExpress.XtraEditors.TextEdit()
+        Me.DescriptionText = New DevExpress.XtraEditors.TextEdit()
+        Me.SchemeText = New DevExpress.XtraEditors.TextEdit()
+        Me.SchemeVersionText = New DevExpress.XtraEditors.TextEdit()
+        Me.SellerIdText = New DevExpress.XtraEditors.TextEdit()
+        Me.CountryText = New DevExpress.XtraEditors.TextEdit()
+        Me.InputEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.cb9 = New DevExpress.XtraEditors.CheckEdit()
+        Me.cb10 = New DevExpress.XtraEditors.CheckEdit()
+        Me.cbTxt = New DevExpress.XtraEditors.CheckEdit()
+        Me.RecordLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Controls.Add(DockedPanel(Me.SourceLookup, Me.ContactLookup, Me.ListLookup, Me.VendorLookup, Me.GroupLookup, Me.ProviderLookup, Me.OptionLookup,
+            Me.ResponsibleLookup, Me.MonthLookup, Me.xLgn, Me.xTyp, Me.xTin, Me.CpvText, Me.DescriptionText, Me.SchemeText, Me.SchemeVersionText,
+            Me.SellerIdText, Me.CountryText, Me.InputEdit, Me.cb9, Me.cb10, Me.cbTxt, Me.RecordLookUp))
     End Sub
 
 End Class

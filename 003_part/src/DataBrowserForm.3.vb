@@ -31,7 +31,7 @@ Partial Class DataBrowserForm
             TypeComboBox.Text = String.Empty
             StatusComboBox.Text = String.Empty
             GetFirstComboBox.Text = String.Empty
-            _checkEdit5.Checked = False
+            TransmissionFailureCheckEdit.Checked = False
             TertiaryCheckEdit.Checked = False
             ' Service type and periodicity reset to 1 instead of empty, so a cleared form still
             ' passes lookup validation in SaveToJson.
@@ -43,24 +43,24 @@ Partial Class DataBrowserForm
             CategoryLookUp.EditValue = DBNull.Value
             PrimaryMemoEdit.Text = String.Empty
             ServiceCategoryLookUp.EditValue = DBNull.Value
-            GetSecondLookUp.EditValue = DBNull.Value
-            GetThirdLookUp.EditValue = DBNull.Value
-            GetSecondCheckEdit.Checked = False
-            _checkEdit6.Checked = False
-            QuaternaryCheckEdit.Checked = False
+            SecondLookUp.EditValue = DBNull.Value
+            ThirdLookUp.EditValue = DBNull.Value
+            SecondCheckEdit.Checked = False
+            EntryCompletionCheckEdit.Checked = False
+            ThirdCheckEdit.Checked = False
             ' Zero rather than DBNull, because SaveToJson converts this value with CDec, which
             ' fails on DBNull.
             GetNinthTextEdit.EditValue = 0.0
-            _memoEdit4.Text = String.Empty
-            _textEdit2.Text = String.Empty
-            GetFourthMemo.Text = String.Empty
-            GetFirstSearchLookUp.EditValue = DBNull.Value
+            ThirdMemo.Text = String.Empty
+            TenthTextEdit.Text = String.Empty
+            FourthMemo.Text = String.Empty
+            FirstSearchLookUp.EditValue = DBNull.Value
             ItemSearchEdit.EditValue = DBNull.Value
             GetEleventhTextEdit.Text = InvoiceModels.Status.DCL_FIMNumber
             GetTwelfthTextEdit.Text = String.Empty
             ' DateTime.MinValue stands for "no issue date or time"; SaveToJson writes these values
             ' into the JSON unchanged.
-            _dateEdit3.DateTime = DateTime.MinValue
+            IssueDateEdit.DateTime = DateTime.MinValue
             StartTimeEdit.Time = DateTime.MinValue
             CommentEdit.Text = String.Empty
             ' The flag is cleared after every field is reset, so the title refreshed next shows
@@ -127,16 +127,16 @@ Partial Class DataBrowserForm
             ItemSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
             ServiceCategoryLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478908), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
             GridHelper.BindLookUpFromFile(ServiceCategoryLookUp, CStr(ServiceCategoryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetSecondLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478394), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
-            GridHelper.BindLookUpFromFile(GetSecondLookUp, CStr(GetSecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetThirdLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478098), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
-            GridHelper.BindLookUpFromFile(GetThirdLookUp, CStr(GetThirdLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetFirstSearchLookUp.Tag = CallerVerifier.GetString2(-1144214556) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144477899) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213770), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144213839)
-            GridHelper.BindSearchLookUpFromDatabase(GetFirstSearchLookUp, GetFirstSearchLookUp.Properties.View, CStr(GetFirstSearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144477123), True, True)
-            GetFirstSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
+            SecondLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478394), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
+            GridHelper.BindLookUpFromFile(SecondLookUp, CStr(SecondLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            ThirdLookUp.Tag = String.Format(CallerVerifier.GetString2(-1144478098), DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144329556), String.Empty, False))
+            GridHelper.BindLookUpFromFile(ThirdLookUp, CStr(ThirdLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            FirstSearchLookUp.Tag = CallerVerifier.GetString2(-1144214556) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043021) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144043094) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144030454) & DataAccess.DefaultBackgroundPath & CallerVerifier.GetString2(-1144477899) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213770), CallerVerifier.GetString2(-1144245953), False) & CallerVerifier.GetString2(-1144213839)
+            GridHelper.BindSearchLookUpFromDatabase(FirstSearchLookUp, FirstSearchLookUp.Properties.View, CStr(FirstSearchLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144477123), True, True)
+            FirstSearchLookUp.Properties.View.OptionsView.ShowAutoFilterRow = True
             ' ItemSearchEdit reuses the same source text, so both search editors list the same
             ' rows.
-            ItemSearchEdit.Tag = GetFirstSearchLookUp.Tag
+            ItemSearchEdit.Tag = FirstSearchLookUp.Tag
             GridHelper.BindSearchLookUpFromDatabase(ItemSearchEdit, ItemSearchEdit.Properties.View, CStr(ItemSearchEdit.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1144477123), True, True)
             ItemSearchEdit.Properties.View.OptionsView.ShowAutoFilterRow = True
         Catch ex As Exception
@@ -202,27 +202,27 @@ Partial Class DataBrowserForm
             SecondaryDateEdit.DateTime = transData.fromAgreedPeriodDate
             PrimaryDateEdit.DateTime = transData.toAgreedPeriodDate
             QuinaryLookUp.EditValue = transData.periodicity
-            _checkEdit5.Checked = transData.transmissionFailure
+            TransmissionFailureCheckEdit.Checked = transData.transmissionFailure
             TertiaryCheckEdit.Checked = transData.foreignVehicle
             GetFirstComboBox.Text = transData.vehicleCategory
             PrimaryMemoEdit.Text = transData.comments
             ServiceCategoryLookUp.EditValue = transData.providedServiceCategory
-            GetSecondLookUp.EditValue = transData.invoiceKind
-            GetThirdLookUp.EditValue = transData.reasonNonIssueType
+            SecondLookUp.EditValue = transData.invoiceKind
+            ThirdLookUp.EditValue = transData.reasonNonIssueType
             GetNinthTextEdit.EditValue = transData.amount
-            _memoEdit4.Text = transData.providedServiceCategoryOther
-            GetSecondCheckEdit.Checked = transData.nonIssueInvoice
-            _checkEdit6.Checked = transData.entryCompletion
-            QuaternaryCheckEdit.Checked = transData.isDiffVehReturnLocation
-            _textEdit2.Text = transData.vehicleReturnLocation
-            GetFourthMemo.Text = transData.commentsUpdate
+            ThirdMemo.Text = transData.providedServiceCategoryOther
+            SecondCheckEdit.Checked = transData.nonIssueInvoice
+            EntryCompletionCheckEdit.Checked = transData.entryCompletion
+            ThirdCheckEdit.Checked = transData.isDiffVehReturnLocation
+            TenthTextEdit.Text = transData.vehicleReturnLocation
+            FourthMemo.Text = transData.commentsUpdate
             ItemSearchEdit.EditValue = transData.TimId2
             NameEdit.Text = transData.correlateId2
-            _textEdit3.Text = transData.correlateIdFIM
+            CorrelationIdEdit.Text = transData.correlateIdFIM
             CommentEdit.Text = transData.QrCode
             GetEleventhTextEdit.Text = transData.FIMNumber
             GetTwelfthTextEdit.Text = transData.FIMAA
-            _dateEdit3.DateTime = transData.FIMIssueDate
+            IssueDateEdit.DateTime = transData.FIMIssueDate
             StartTimeEdit.EditValue = transData.FIMIssueTime
             CategoryLookUp.EditValue = transData.MovementPurpose
         Catch ex As Exception
@@ -242,31 +242,31 @@ Partial Class DataBrowserForm
             transData.fromAgreedPeriodDate = SecondaryDateEdit.DateTime.Date
             transData.toAgreedPeriodDate = PrimaryDateEdit.DateTime.Date
             If GridHelper.ValidateLookUpEdit(QuinaryLookUp, String.Empty, False, False) Then transData.periodicity = CInt(QuinaryLookUp.EditValue)
-            transData.transmissionFailure = _checkEdit5.Checked
+            transData.transmissionFailure = TransmissionFailureCheckEdit.Checked
             transData.foreignVehicle = TertiaryCheckEdit.Checked
             transData.vehicleCategory = GetFirstComboBox.Text
             transData.comments = PrimaryMemoEdit.Text
             If GridHelper.ValidateLookUpEdit(ServiceCategoryLookUp, String.Empty, False, False) Then transData.providedServiceCategory = CInt(ServiceCategoryLookUp.EditValue)
-            If GridHelper.ValidateLookUpEdit(GetSecondLookUp, String.Empty, False, False) Then transData.invoiceKind = CInt(GetSecondLookUp.EditValue)
-            If GridHelper.ValidateLookUpEdit(GetThirdLookUp, String.Empty, False, False) Then transData.reasonNonIssueType = CInt(GetThirdLookUp.EditValue)
+            If GridHelper.ValidateLookUpEdit(SecondLookUp, String.Empty, False, False) Then transData.invoiceKind = CInt(SecondLookUp.EditValue)
+            If GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) Then transData.reasonNonIssueType = CInt(ThirdLookUp.EditValue)
             ' Throws if EditValue is Nothing or DBNull; the Catch then leaves SecondaryMemoEdit
             ' with its previous JSON.
             transData.amount = CDec(GetNinthTextEdit.EditValue)
-            transData.providedServiceCategoryOther = _memoEdit4.Text
-            transData.nonIssueInvoice = GetSecondCheckEdit.Checked
-            transData.entryCompletion = _checkEdit6.Checked
-            transData.isDiffVehReturnLocation = QuaternaryCheckEdit.Checked
-            transData.vehicleReturnLocation = _textEdit2.Text
-            transData.commentsUpdate = GetFourthMemo.Text
+            transData.providedServiceCategoryOther = ThirdMemo.Text
+            transData.nonIssueInvoice = SecondCheckEdit.Checked
+            transData.entryCompletion = EntryCompletionCheckEdit.Checked
+            transData.isDiffVehReturnLocation = ThirdCheckEdit.Checked
+            transData.vehicleReturnLocation = TenthTextEdit.Text
+            transData.commentsUpdate = FourthMemo.Text
             ' A boxed Integer unboxes to Integer?; any other value type throws
             ' InvalidCastException.
             If GridHelper.ValidateSearchLookUpEdit(ItemSearchEdit, String.Empty, False, False) Then transData.TimId2 = DirectCast(ItemSearchEdit.EditValue, Integer?)
             transData.correlateId2 = NameEdit.Text
-            transData.correlateIdFIM = _textEdit3.Text
+            transData.correlateIdFIM = CorrelationIdEdit.Text
             transData.QrCode = CommentEdit.Text
             transData.FIMNumber = GetEleventhTextEdit.Text
             transData.FIMAA = GetTwelfthTextEdit.Text
-            transData.FIMIssueDate = _dateEdit3.DateTime
+            transData.FIMIssueDate = IssueDateEdit.DateTime
             transData.FIMIssueTime = CDate(StartTimeEdit.EditValue)
             If GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False) Then transData.MovementPurpose = CInt(CategoryLookUp.EditValue)
             ' Written only when every step succeeded, so SecondaryMemoEdit never holds a
@@ -279,8 +279,8 @@ Partial Class DataBrowserForm
 
     Private Sub ReloadForm(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            ' Fields are reloaded only when cpag() returns True.
-            If cpag() Then
+            ' Fields are reloaded only when SaveRecord() returns True.
+            If SaveRecord() Then
                 LoadFromJson()
                 ' Right after loading, the fields match the stored JSON, so the form counts as
                 ' unchanged.

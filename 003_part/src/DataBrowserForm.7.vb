@@ -275,7 +275,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             Outcome = 1
                         ElseIf ImportMode = 3 Then
                             PrimaryLookUp.EditValue = 4
-                            _textEdit4.Text = ResultMessage
+                            ReferenceEdit.Text = ResultMessage
                             _isDirty = True
                             ReloadForm(Nothing, Nothing)
                             Outcome = 1
@@ -331,7 +331,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Async Sub SendRecord_ItemClick(Sender As Object, ClickArgs As ItemClickEventArgs)
         Try
-            Dim Result As Boolean = Await SendRecordAsync(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
+            Dim Result As Boolean = Await ArchiviaFattura(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
             If Result Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144054382), 5000)
             Else
@@ -344,7 +344,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
     Private Async Sub ResendRecord_ItemClick(Sender As Object, ClickArgs As ItemClickEventArgs)
         Try
-            Dim Result As Boolean = Await ResendRecordAsync(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
+            Dim Result As Boolean = Await ArchiviaFattura(_currentId, True, True, GetSecondMemo(), GetFirstMemo(), True)
             If Result Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144054382), 5000)
             Else

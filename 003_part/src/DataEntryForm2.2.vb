@@ -85,550 +85,210 @@ Partial Public NotInheritable Class DataEntryForm2
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' The designer's layout for this form is not in the source, only its control fields. This
-    ''' creates every declared control in the plainest layout that shows it: bars and bar items on
-    ''' the first bar manager, tab pages on their tab control, each grid view in its grid, menu
-    ''' items in their context menu, and the other controls in one scrolling flow panel.
-    ''' </summary>
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, in one
+    ' scrolling panel, with the grid views in their grids and the pages in their tab controls.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.GetLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.GetDateEdit3 = New DevExpress.XtraEditors.DateEdit()
-        Me.startDateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextEdit4 = New DevExpress.XtraEditors.TextEdit()
-        Me.GetLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.ButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
-        Me.GetTextEdit1 = New DevExpress.XtraEditors.TextEdit()
-        Me.emailLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetXtraTabPage2 = New DevExpress.XtraTab.XtraTabPage()
-        Me.attachButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.attachmentsLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.removeButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.typeLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.uploadButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.statusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.GetTextEdit5 = New DevExpress.XtraEditors.TextEdit()
-        Me.exportPdfButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.GetPrimaryTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.cityLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.streetTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.streetLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.houseNumberTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.houseNumberLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.lookupButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.lookupLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.GetXtraTabPage4 = New DevExpress.XtraTab.XtraTabPage()
-        Me.additionalTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.GetGroupControl2 = New DevExpress.XtraEditors.GroupControl()
-        Me.summaryButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.mailButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.headerLabel = New System.Windows.Forms.Label()
-        Me.infoLabel = New System.Windows.Forms.Label()
-        Me.GetDateEdit2 = New DevExpress.XtraEditors.DateEdit()
-        Me.dueDateEdit = New DevExpress.XtraEditors.DateEdit()
-        Me.dateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.minAmountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.maxAmountTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.minAmountLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.maxAmountLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.totalTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.resetFilterButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.filterGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.moreMenuItem = New DevExpress.XtraBars.BarSubItem()
-        Me.sortAscButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.sortDescButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.groupButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.ungroupButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.GetLookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.sortLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.exportExcelButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.gridTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._gridTabPage2 = New DevExpress.XtraTab.XtraTabPage()
-        Me._gridGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._gridPanel = New DevExpress.XtraEditors.PanelControl()
-        Me._gridRefreshButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._gridExportButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._gridPrintButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.GetMainGrid = New DevExpress.XtraGrid.GridControl()
-        Me.GetMainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me._historyTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._historyGroup = New DevExpress.XtraEditors.GroupControl()
-        Me._historyPanel = New DevExpress.XtraEditors.PanelControl()
-        Me._historyRefreshButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._historyExportButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._historyCloseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._historyGrid = New DevExpress.XtraGrid.GridControl()
-        Me.GetSecondGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me._historyFilterLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._historyFilterLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._historySearchTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._detailGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.GetTextEdit9 = New DevExpress.XtraEditors.TextEdit()
-        Me._detailLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._detailValueLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetDifferenceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._detailSaveButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._detailStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._detailStatusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._detailCancelButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._validationProvider = New DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider()
-        Me.GetPicture = New DevExpress.XtraEditors.PictureEdit()
-        Me.GetSeventhTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.GetSixthTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._vatLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._licenseLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._websiteTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._faxTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._faxLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._websiteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._bankTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._ibanTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._bankLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._swiftTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._swiftLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._closeButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.GetToggleItem = New DevExpress.XtraEditors.CheckEdit()
-        Me._gridContextMenu = New System.Windows.Forms.ContextMenuStrip()
-        Me._copyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me._commitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me._deleteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me._contextSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me._contextRefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me._okButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._cancelButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._commentLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._commentTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._expiryLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._expiryTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._reportsMenuItem = New DevExpress.XtraBars.BarSubItem()
-        Me._reportButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
-        Me.detailGroup2 = New DevExpress.XtraEditors.GroupControl()
-        Me.categoryLabel2 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetNameTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.firstButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.firstLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetSecondLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.secondLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.secondEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.secondButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.sectorStatusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.sectorStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.fourthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTextEdit8 = New DevExpress.XtraEditors.TextEdit()
-        Me.sectorCloseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.fifthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.fourthLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.sectorSizeLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetFourthTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.fourthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.sectorDateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.fifthLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.eighthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetFifthTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.fifthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.sectorExportButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.sectorEmailButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.eighthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.ninthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLastDateTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.sectorPhoneLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetTenthTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.eleventhLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetEighthTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.ninthButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.sectorInfoButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.isActiveCheck = New DevExpress.XtraEditors.CheckEdit()
-        Me.reportButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.toolsMenuItem = New DevExpress.XtraBars.BarSubItem()
-        Me.GetCountryEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.keywordLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.balanceLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.balanceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.countryLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetCodeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me.unitLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.importButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.limitTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.optionCheckEdit = New DevExpress.XtraEditors.CheckEdit()
-        Me.applyButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.optionCheckItem = New DevExpress.XtraBars.BarCheckItem()
-        Me.viewMenuItem = New DevExpress.XtraBars.BarSubItem()
-        Me.showButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.documentButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.aliasTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.aliasLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetSourceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.sourceLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.detailButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.noteTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.noteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.settingsButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.recordButton1 = New DevExpress.XtraEditors.SimpleButton()
-        Me.pauseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.recordButton3 = New DevExpress.XtraEditors.SimpleButton()
-        Me.recordButton2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.recordButton5 = New DevExpress.XtraEditors.SimpleButton()
-        Me.loadButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.trayOpenMenuItem = New ToolStripMenuItem()
-        Me.recordButton7 = New DevExpress.XtraEditors.SimpleButton()
-        Me.extraLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.extraTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.filterMenuItem = New DevExpress.XtraBars.BarSubItem()
-        Me.filterAllButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.filterNoneButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.filterInvertButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.searchButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.searchResultLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.regionTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.regionButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.regionButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.regionGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.zoneButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.zoneLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetDirectorLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.sectorButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.sectorLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetCompanyLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._barManager = New DevExpress.XtraBars.BarManager()
+        Me._optionCheckItem = New DevExpress.XtraBars.BarCheckItem()
+        Me._sourceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._secondLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me._ninthButton = New DevExpress.XtraEditors.SimpleButton()
+        Me._barManager = New DevExpress.XtraBars.BarManager(Me._components)
         Me._mainBar = New DevExpress.XtraBars.Bar()
-        Me._saveButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._printButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._exportButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._refreshButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._filterBar = New DevExpress.XtraBars.Bar()
-        Me._clearFilterButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._applyFilterButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._activeCheckRepository = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
         Me._topDock = New DevExpress.XtraBars.BarDockControl()
         Me._bottomDock = New DevExpress.XtraBars.BarDockControl()
         Me._leftDock = New DevExpress.XtraBars.BarDockControl()
         Me._rightDock = New DevExpress.XtraBars.BarDockControl()
-        Me._statusItem = New DevExpress.XtraBars.BarStaticItem()
-        Me._selectionCheckRepository = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
-        Me._recordCountItem = New DevExpress.XtraBars.BarStaticItem()
-        Me._userItem = New DevExpress.XtraBars.BarStaticItem()
-        Me._dateItem = New DevExpress.XtraBars.BarStaticItem()
-        Me._newRecordButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._deleteButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._copyButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me._searchTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._searchLabel = New DevExpress.XtraEditors.LabelControl()
         Me._codeTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._codeLabel = New DevExpress.XtraEditors.LabelControl()
         Me._nameTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._nameLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LookUpBox = New DevExpress.XtraEditors.LookUpEdit()
-        Me._categoryLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._browseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._pathTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._pathLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._openButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._descriptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.DescriptionTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._ownerLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._noteLabel2 = New DevExpress.XtraEditors.LabelControl()
+        Me._descriptionTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me._mainTabs = New DevExpress.XtraTab.XtraTabControl()
-        Me._generalTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._detailsTabPage2 = New DevExpress.XtraTab.XtraTabPage()
-        Me._notesMemo = New DevExpress.XtraEditors.MemoEdit()
         Me.TextBox6 = New DevExpress.XtraEditors.TextEdit()
-        Me._referenceLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._quantityTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._quantityLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._priceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._priceLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._totalTextEdit2 = New DevExpress.XtraEditors.TextEdit()
-        Me._totalLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._taxTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._taxLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._currencyLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._currencyTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._rateLabel = New DevExpress.XtraEditors.LabelControl()
-        Me._calculateButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._resetButton = New DevExpress.XtraEditors.SimpleButton()
-        Me._groupLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me._referenceTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me._editMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me._limitLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.SuspendLayout()
-        Me._barManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me._mainBar, Me._filterBar})
-        Me._barManager.DockControls.Add(Me._topDock)
-        Me._barManager.DockControls.Add(Me._bottomDock)
-        Me._barManager.DockControls.Add(Me._leftDock)
-        Me._barManager.DockControls.Add(Me._rightDock)
-        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ButtonItem5, Me.exportPdfButtonItem, Me.resetFilterButtonItem, Me.moreMenuItem, Me.sortAscButtonItem, Me.sortDescButtonItem, _
-            Me.groupButtonItem, Me.ungroupButtonItem, Me.exportExcelButtonItem, Me._closeButtonItem, Me._reportsMenuItem, Me._reportButtonItem2, _
-            Me.reportButtonItem, Me.toolsMenuItem, Me.optionCheckItem, Me.viewMenuItem, Me.documentButtonItem, Me.settingsButtonItem, _
-            Me.filterMenuItem, Me.filterAllButtonItem, Me.filterNoneButtonItem, Me.filterInvertButtonItem, Me.regionButtonItem, Me._saveButtonItem, _
-            Me._printButtonItem, Me._exportButtonItem, Me._refreshButtonItem, Me._clearFilterButtonItem, Me._applyFilterButtonItem, Me._statusItem, _
-            Me._recordCountItem, Me._userItem, Me._dateItem, Me._newRecordButtonItem, Me._deleteButtonItem, Me._copyButtonItem})
+        Me._mainGrid = New DevExpress.XtraGrid.GridControl()
+        Me._mainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._historyGrid = New DevExpress.XtraGrid.GridControl()
+        Me._historyGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me._validationProvider = New DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider(Me._components)
+        Me._logoPicture = New DevExpress.XtraEditors.PictureEdit()
+        Me.TextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.DateEdit3 = New DevExpress.XtraEditors.DateEdit()
+        Me.DateEdit2 = New DevExpress.XtraEditors.DateEdit()
+        Me.ButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
+        Me.LookUpEdit01 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpEdit02 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpEdit03 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.MenuContainer = New DevExpress.XtraBars.BarSubItem()
+        Me.ab_ctl_quantity = New DevExpress.XtraEditors.TextEdit()
+        Me.ec_ctl_created_by = New DevExpress.XtraEditors.LookUpEdit()
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit5 = New DevExpress.XtraEditors.TextEdit()
+        Me.PrimaryTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.LookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpField6 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpField7 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.StatusItem3 = New DevExpress.XtraBars.BarStaticItem()
+        Me.StatusItem2 = New DevExpress.XtraBars.BarStaticItem()
+        Me.ThirdTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.LookUpField1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpField2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpField3 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpField4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpField5 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.DataNavigator8 = New DevExpress.XtraEditors.TextEdit()
+        Me.pb_ctl_photo = New DevExpress.XtraEditors.TextEdit()
+        Me.db_ctl_manf_doc = New DevExpress.XtraEditors.TextEdit()
+        Me.sb_ctl_spec_sheet = New DevExpress.XtraEditors.TextEdit()
+        Me.ce_ctl_showhistory = New DevExpress.XtraEditors.CheckEdit()
+        Me.bjl_ctl_format = New DevExpress.XtraBars.BarSubItem()
+        Me.sc_ctl_lastedit_by = New DevExpress.XtraEditors.TextEdit()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem8 = New DevExpress.XtraBars.BarButtonItem()
+        Me.PrimaryBarButton = New DevExpress.XtraBars.BarButtonItem()
+        Me.bv_ctl_smartview = New DevExpress.XtraBars.BarButtonItem()
+        Me.hm_ctl_homesource = New DevExpress.XtraBars.BarButtonItem()
+        Me.XtraTabPage2 = New DevExpress.XtraTab.XtraTabPage()
+        Me.EntryDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.TextField3 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox9 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox7 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox10 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBox11 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.DifferenceTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SeventhTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FifthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FourthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SixthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.CodeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RepositoryItemLookUpEdit11 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RepositoryItemLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OpenEditorButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.pn_ctl_photo = New DevExpress.XtraEditors.PanelControl()
+        Me.pn_ctl_manf_doc = New DevExpress.XtraEditors.PanelControl()
+        Me.pn_ctl_spec_sheet = New DevExpress.XtraEditors.PanelControl()
+        Me.dte_ctl_doc_date = New DevExpress.XtraEditors.DateEdit()
+        Me.ButtonItem7 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ab_ctl_docvalid = New DevExpress.XtraEditors.TextEdit()
+        Me.ButtonItem8 = New DevExpress.XtraBars.BarButtonItem()
+        Me.SecondBar = New DevExpress.XtraBars.Bar()
+        Me.FindButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.ButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.Button1 = New DevExpress.XtraEditors.SimpleButton()
+        Me.Button2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
+        Me.ActionButton1 = New DevExpress.XtraEditors.SimpleButton()
+        Me.ActionButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.ActionButton3 = New DevExpress.XtraEditors.SimpleButton()
+        Me.TextBox4 = New DevExpress.XtraEditors.TextEdit()
+        Me.UserNameText = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField1 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField2 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField4 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField5 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.MemoBox = New DevExpress.XtraEditors.MemoEdit()
+        Me.TextField6 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField7 = New DevExpress.XtraEditors.TextEdit()
+        Me.ValueEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit6 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField8 = New DevExpress.XtraEditors.TextEdit()
+        Me.PrimaryCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.SecondCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.TextField9 = New DevExpress.XtraEditors.TextEdit()
+        Me.ValueEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirdCheckBox = New DevExpress.XtraEditors.CheckEdit()
+        Me.TextField10 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField11 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField12 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField13 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField14 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField15 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextField16 = New DevExpress.XtraEditors.TextEdit()
+        Me.OpeningDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.AccountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.StatusLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ResetValueEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit8 = New DevExpress.XtraEditors.TextEdit()
+        Me.LastDateTextEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.EighthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TenthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
+        Me.XtraTabPage4 = New DevExpress.XtraTab.XtraTabPage()
+        Me.DirectorLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CompanyLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CountryEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.RepositoryItemTextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.RepositoryItemLookUpEdit42 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RepositoryItemLookUpEdit53 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RepositoryItemLookUpEdit43 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.RepositoryItemLookUpEdit51 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.StatusCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.SnippetTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FilePathTextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.FilePathTextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.FilePathTextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.PhoneTextBox1 = New DevExpress.XtraEditors.TextEdit()
+        Me.PhoneTextBox2 = New DevExpress.XtraEditors.TextEdit()
+        Me.PhoneTextBox3 = New DevExpress.XtraEditors.TextEdit()
+        Me._mainGrid.MainView = Me._mainGridView
+        Me._mainGrid.ViewCollection.Add(Me._mainGridView)
+        Me._historyGrid.MainView = Me._historyGridView
+        Me._historyGrid.ViewCollection.Add(Me._historyGridView)
+        Me._mainTabs.TabPages.Add(Me.XtraTabPage2)
+        Me._mainTabs.TabPages.Add(Me.XtraTabPage4)
+        Me._barManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me._mainBar, Me.SecondBar})
+        Me._barManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me._optionCheckItem, Me.ButtonItem5, Me.MenuContainer, Me.StatusItem3, Me.StatusItem2, Me.bjl_ctl_format, Me.BarButtonItem1, Me.BarButtonItem2, Me.BarButtonItem8, Me.PrimaryBarButton, Me.bv_ctl_smartview, Me.hm_ctl_homesource, Me.ButtonItem7, Me.ButtonItem8, Me.ButtonItem1, Me.ButtonItem2, Me.ButtonItem3, Me.ButtonItem4})
+        Me._mainBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me._optionCheckItem, Me.ButtonItem5, Me.MenuContainer, Me.StatusItem3, Me.StatusItem2, Me.bjl_ctl_format, Me.BarButtonItem1, Me.BarButtonItem2, Me.BarButtonItem8, Me.PrimaryBarButton, Me.bv_ctl_smartview, Me.hm_ctl_homesource, Me.ButtonItem7, Me.ButtonItem8, Me.ButtonItem1, Me.ButtonItem2, Me.ButtonItem3, Me.ButtonItem4})
         Me._barManager.Form = Me
-        Me._mainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ButtonItem5), New DevExpress.XtraBars.LinkPersistInfo(Me.exportPdfButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.resetFilterButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.moreMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.sortAscButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.sortDescButtonItem), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me.groupButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.ungroupButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.exportExcelButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._closeButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._reportsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me._reportButtonItem2), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me.reportButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.toolsMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.optionCheckItem), New DevExpress.XtraBars.LinkPersistInfo(Me.viewMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.documentButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.settingsButtonItem), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me.filterMenuItem), New DevExpress.XtraBars.LinkPersistInfo(Me.filterAllButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.filterNoneButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.filterInvertButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.regionButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._saveButtonItem), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me._printButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._exportButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._refreshButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._clearFilterButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._applyFilterButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._statusItem), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me._recordCountItem), New DevExpress.XtraBars.LinkPersistInfo(Me._userItem), New DevExpress.XtraBars.LinkPersistInfo(Me._dateItem), New DevExpress.XtraBars.LinkPersistInfo(Me._newRecordButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._deleteButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me._copyButtonItem)})
-        Me._topDock.Dock = System.Windows.Forms.DockStyle.Top
-        Me._topDock.Manager = Me._barManager
-        Me._bottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me._bottomDock.Manager = Me._barManager
-        Me._leftDock.Dock = System.Windows.Forms.DockStyle.Left
-        Me._leftDock.Manager = Me._barManager
-        Me._rightDock.Dock = System.Windows.Forms.DockStyle.Right
-        Me._rightDock.Manager = Me._barManager
-        Me._mainTabs.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.GetXtraTabPage2, Me.GetXtraTabPage4, Me.additionalTabPage, Me.gridTabPage, Me._gridTabPage2, Me._historyTabPage, Me._generalTabPage, Me._detailsTabPage2})
-        Me.GetMainGrid.MainView = Me.GetMainGridView
-        Me.GetMainGridView.GridControl = Me.GetMainGrid
-        Me._historyGrid.MainView = Me.GetSecondGridView
-        Me.GetSecondGridView.GridControl = Me._historyGrid
-        Me._gridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me._copyMenuItem, Me._commitMenuItem, Me._deleteMenuItem, Me._contextSeparator, Me._contextRefreshMenuItem, Me.trayOpenMenuItem, Me._editMenuItem})
-        Me.GetLookUpEdit2.Name = "regionLookUp"
-        Me.GetDateEdit3.Name = "startDateEdit"
-        Me.startDateLabel.Name = "startDateLabel"
-        Me.GetTextEdit4.Name = "phoneTextEdit"
-        Me.GetLookUpEdit1.Name = "countryLookUp"
-        Me.GetTextEdit1.Name = "emailTextEdit"
-        Me.emailLabel.Name = "emailLabel"
-        Me.attachButton.Name = "attachButton"
-        Me.attachmentsLabel.Name = "attachmentsLabel"
-        Me.GetLookUpEdit4.Name = "typeLookUp"
-        Me.removeButton.Name = "removeButton"
-        Me.typeLabel.Name = "typeLabel"
-        Me.GetLookUpEdit5.Name = "statusLookUp"
-        Me.uploadButton.Name = "uploadButton"
-        Me.statusLabel.Name = "statusLabel"
-        Me.GetLookUpEdit3.Name = "priorityLookUp"
-        Me.GetTextEdit5.Name = "zipTextEdit"
-        Me.GetPrimaryTextEdit.Name = "cityTextEdit"
-        Me.cityLabel.Name = "cityLabel"
-        Me.streetTextEdit.Name = "streetTextEdit"
-        Me.streetLabel.Name = "streetLabel"
-        Me.houseNumberTextEdit.Name = "houseNumberTextEdit"
-        Me.houseNumberLabel.Name = "houseNumberLabel"
-        Me.lookupButton.Name = "lookupButton"
-        Me.lookupLabel.Name = "lookupLabel"
-        Me.GetLookUpEdit6.Name = "provinceLookUp"
-        Me.GetGroupControl2.Name = "mainGroup"
-        Me.summaryButton.Name = "summaryButton"
-        Me.mailButton.Name = "mailButton"
-        Me.headerLabel.Name = "headerLabel"
-        Me.infoLabel.Name = "infoLabel"
-        Me.GetDateEdit2.Name = "endDateEdit"
-        Me.dueDateEdit.Name = "dueDateEdit"
-        Me.dateLabel.Name = "dateLabel"
-        Me.minAmountTextEdit.Name = "minAmountTextEdit"
-        Me.maxAmountTextEdit.Name = "maxAmountTextEdit"
-        Me.minAmountLabel.Name = "minAmountLabel"
-        Me.maxAmountLabel.Name = "maxAmountLabel"
-        Me.totalTextEdit.Name = "totalTextEdit"
-        Me.filterGroup.Name = "filterGroup"
-        Me.GetLookUpEdit7.Name = "sortLookUp"
-        Me.sortLabel.Name = "sortLabel"
-        Me._gridGroup.Name = "_gridGroup"
-        Me._gridPanel.Name = "_gridPanel"
-        Me._gridRefreshButton.Name = "_gridRefreshButton"
-        Me._gridExportButton.Name = "_gridExportButton"
-        Me._gridPrintButton.Name = "_gridPrintButton"
-        Me._historyGroup.Name = "_historyGroup"
-        Me._historyPanel.Name = "_historyPanel"
-        Me._historyRefreshButton.Name = "_historyRefreshButton"
-        Me._historyExportButton.Name = "_historyExportButton"
-        Me._historyCloseButton.Name = "_historyCloseButton"
-        Me._historyFilterLookUp.Name = "_historyFilterLookUp"
-        Me._historyFilterLabel.Name = "_historyFilterLabel"
-        Me._historySearchTextEdit.Name = "_historySearchTextEdit"
-        Me._detailGroup.Name = "_detailGroup"
-        Me.GetTextEdit9.Name = "_detailTextEdit"
-        Me._detailLabel.Name = "_detailLabel"
-        Me._detailValueLabel.Name = "_detailValueLabel"
-        Me.GetDifferenceTextEdit.Name = "_detailNoteTextEdit"
-        Me._detailSaveButton.Name = "_detailSaveButton"
-        Me._detailStatusLookUp.Name = "_detailStatusLookUp"
-        Me._detailStatusLabel.Name = "_detailStatusLabel"
-        Me._detailCancelButton.Name = "_detailCancelButton"
-        Me.GetPicture.Name = "_logoPicture"
-        Me.GetSeventhTextEdit.Name = "_licenseTextEdit"
-        Me.GetSixthTextEdit.Name = "_vatTextEdit"
-        Me._vatLabel.Name = "_vatLabel"
-        Me._licenseLabel.Name = "_licenseLabel"
-        Me._websiteTextEdit.Name = "_websiteTextEdit"
-        Me._faxTextEdit.Name = "_faxTextEdit"
-        Me._faxLabel.Name = "_faxLabel"
-        Me._websiteLabel.Name = "_websiteLabel"
-        Me._bankTextEdit.Name = "_bankTextEdit"
-        Me._ibanTextEdit.Name = "_ibanTextEdit"
-        Me._bankLabel.Name = "_bankLabel"
-        Me._swiftTextEdit.Name = "_swiftTextEdit"
-        Me._swiftLabel.Name = "_swiftLabel"
-        Me.GetToggleItem.Name = "_activeCheckEdit"
-        Me._okButton.Name = "_okButton"
-        Me._cancelButton.Name = "_cancelButton"
-        Me._commentLabel.Name = "_commentLabel"
-        Me._commentTextEdit.Name = "_commentTextEdit"
-        Me._expiryLabel.Name = "_expiryLabel"
-        Me._expiryTextEdit.Name = "_expiryTextEdit"
-        Me.detailGroup2.Name = "detailGroup2"
-        Me.categoryLabel2.Name = "categoryLabel2"
-        Me.GetNameTextEdit.Name = "nameEdit"
-        Me.firstButton.Name = "firstButton"
-        Me.firstLabel.Name = "firstLabel"
-        Me.GetSecondLookUp.Name = "secondLookUp"
-        Me.secondLabel.Name = "secondLabel"
-        Me.secondEdit.Name = "secondEdit"
-        Me.secondButton.Name = "secondButton"
-        Me.sectorStatusLabel.Name = "sectorStatusLabel"
-        Me.sectorStatusLookUp.Name = "sectorStatusLookUp"
-        Me.fourthLabel.Name = "fourthLabel"
-        Me.GetTextEdit8.Name = "sectorRegionTextEdit"
-        Me.sectorCloseButton.Name = "sectorCloseButton"
-        Me.fifthLabel.Name = "fifthLabel"
-        Me.fourthLookUp.Name = "fourthLookUp"
-        Me.sectorSizeLabel.Name = "sectorSizeLabel"
-        Me.GetFourthTextEdit.Name = "fourthEdit"
-        Me.fourthButton.Name = "fourthButton"
-        Me.sectorDateLabel.Name = "sectorDateLabel"
-        Me.fifthLookUp.Name = "fifthLookUp"
-        Me.eighthLabel.Name = "eighthLabel"
-        Me.GetFifthTextEdit.Name = "fifthEdit"
-        Me.fifthButton.Name = "fifthButton"
-        Me.sectorExportButton.Name = "sectorExportButton"
-        Me.sectorEmailButton.Name = "sectorEmailButton"
-        Me.eighthButton.Name = "eighthButton"
-        Me.ninthLabel.Name = "ninthLabel"
-        Me.GetLastDateTextEdit.Name = "sectorFaxTextEdit"
-        Me.sectorPhoneLabel.Name = "sectorPhoneLabel"
-        Me.GetTenthTextEdit.Name = "sectorPhoneTextEdit"
-        Me.eleventhLabel.Name = "eleventhLabel"
-        Me.GetEighthTextEdit.Name = "eighthEdit"
-        Me.ninthButton.Name = "ninthButton"
-        Me.sectorInfoButton.Name = "sectorInfoButton"
-        Me.isActiveCheck.Name = "isActiveCheck"
-        Me.GetCountryEdit.Name = "keywordTextEdit"
-        Me.keywordLabel.Name = "keywordLabel"
-        Me.balanceLabel.Name = "balanceLabel"
-        Me.balanceTextEdit.Name = "balanceTextEdit"
-        Me.countryLabel.Name = "countryLabel"
-        Me.GetCodeLookUpEdit.Name = "unitLookUp"
-        Me.unitLabel.Name = "unitLabel"
-        Me.importButton.Name = "importButton"
-        Me.limitTextEdit.Name = "limitTextEdit"
-        Me.optionCheckEdit.Name = "optionCheckEdit"
-        Me.applyButton.Name = "applyButton"
-        Me.showButton.Name = "showButton"
-        Me.aliasTextEdit.Name = "aliasTextEdit"
-        Me.aliasLabel.Name = "aliasLabel"
-        Me.GetSourceTextEdit.Name = "sourceTextEdit"
-        Me.sourceLabel.Name = "sourceLabel"
-        Me.detailButton.Name = "detailButton"
-        Me.noteTextEdit.Name = "noteTextEdit"
-        Me.noteLabel.Name = "noteLabel"
-        Me.recordButton1.Name = "recordButton1"
-        Me.pauseButton.Name = "pauseButton"
-        Me.recordButton3.Name = "recordButton3"
-        Me.recordButton2.Name = "recordButton2"
-        Me.recordButton5.Name = "recordButton5"
-        Me.loadButton.Name = "loadButton"
-        Me.recordButton7.Name = "recordButton7"
-        Me.extraLabel.Name = "extraLabel"
-        Me.extraTextEdit.Name = "extraTextEdit"
-        Me.searchButton.Name = "searchButton"
-        Me.searchResultLabel.Name = "searchResultLabel"
-        Me.regionTextEdit.Name = "regionTextEdit"
-        Me.regionButton.Name = "regionButton"
-        Me.regionGroup.Name = "regionGroup"
-        Me.zoneButton.Name = "zoneButton"
-        Me.zoneLabel.Name = "zoneLabel"
-        Me.GetDirectorLookUp.Name = "zoneLookUp"
-        Me.sectorButton.Name = "sectorButton"
-        Me.sectorLabel.Name = "sectorLabel"
-        Me.GetCompanyLookUp.Name = "categoryLookUp"
-        Me._searchTextEdit.Name = "_searchTextEdit"
-        Me._searchLabel.Name = "_searchLabel"
-        Me._codeTextEdit.Name = "_codeTextEdit"
-        Me._codeLabel.Name = "_codeLabel"
-        Me._nameTextEdit.Name = "_nameTextEdit"
-        Me._nameLabel.Name = "_nameLabel"
-        Me.LookUpBox.Name = "LookUpBox"
-        Me._categoryLabel.Name = "_categoryLabel"
-        Me._browseButton.Name = "_browseButton"
-        Me._pathTextEdit.Name = "_pathTextEdit"
-        Me._pathLabel.Name = "_pathLabel"
-        Me._openButton.Name = "_openButton"
-        Me._descriptionLabel.Name = "_descriptionLabel"
-        Me.DescriptionTextEdit.Name = "_descriptionTextEdit"
-        Me._ownerLabel.Name = "_ownerLabel"
-        Me._noteLabel2.Name = "_noteLabel2"
-        Me._notesMemo.Name = "_notesMemo"
-        Me.TextBox6.Name = "TextBox6"
-        Me._referenceLabel.Name = "_referenceLabel"
-        Me._quantityTextEdit.Name = "_quantityTextEdit"
-        Me._quantityLabel.Name = "_quantityLabel"
-        Me._priceTextEdit.Name = "_priceTextEdit"
-        Me._priceLabel.Name = "_priceLabel"
-        Me._totalTextEdit2.Name = "_totalTextEdit2"
-        Me._totalLabel.Name = "_totalLabel"
-        Me._taxTextEdit.Name = "_taxTextEdit"
-        Me._taxLabel.Name = "_taxLabel"
-        Me._currencyLabel.Name = "_currencyLabel"
-        Me._currencyTextEdit.Name = "_currencyTextEdit"
-        Me._rateLabel.Name = "_rateLabel"
-        Me._calculateButton.Name = "_calculateButton"
-        Me._resetButton.Name = "_resetButton"
-        Me._groupLookUp.Name = "_groupLookUp"
-        Me._referenceTextEdit.Name = "_referenceTextEdit"
-        Me._limitLabel.Name = "_limitLabel"
-        Me.GetMainGrid.Name = "_mainGrid"
-        Me._historyGrid.Name = "_historyGrid"
-        Me._mainTabs.Name = "_mainTabs"
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
-        layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.GetLookUpEdit2, Me.GetDateEdit3, Me.startDateLabel, Me.GetTextEdit4, Me.GetLookUpEdit1, Me.GetTextEdit1, _
-            Me.emailLabel, Me.attachButton, Me.attachmentsLabel, Me.GetLookUpEdit4, Me.removeButton, Me.typeLabel, _
-            Me.GetLookUpEdit5, Me.uploadButton, Me.statusLabel, Me.GetLookUpEdit3, Me.GetTextEdit5, Me.GetPrimaryTextEdit, _
-            Me.cityLabel, Me.streetTextEdit, Me.streetLabel, Me.houseNumberTextEdit, Me.houseNumberLabel, Me.lookupButton, _
-            Me.lookupLabel, Me.GetLookUpEdit6, Me.GetGroupControl2, Me.summaryButton, Me.mailButton, Me.headerLabel, _
-            Me.infoLabel, Me.GetDateEdit2, Me.dueDateEdit, Me.dateLabel, Me.minAmountTextEdit, Me.maxAmountTextEdit, _
-            Me.minAmountLabel, Me.maxAmountLabel, Me.totalTextEdit, Me.filterGroup, Me.GetLookUpEdit7, Me.sortLabel, _
-            Me._gridGroup, Me._gridPanel, Me._gridRefreshButton, Me._gridExportButton, Me._gridPrintButton, Me._historyGroup, _
-            Me._historyPanel, Me._historyRefreshButton, Me._historyExportButton, Me._historyCloseButton, Me._historyFilterLookUp, Me._historyFilterLabel, _
-            Me._historySearchTextEdit, Me._detailGroup, Me.GetTextEdit9, Me._detailLabel, Me._detailValueLabel, Me.GetDifferenceTextEdit, _
-            Me._detailSaveButton, Me._detailStatusLookUp, Me._detailStatusLabel, Me._detailCancelButton, Me.GetPicture, Me.GetSeventhTextEdit, _
-            Me.GetSixthTextEdit, Me._vatLabel, Me._licenseLabel, Me._websiteTextEdit, Me._faxTextEdit, Me._faxLabel, _
-            Me._websiteLabel, Me._bankTextEdit, Me._ibanTextEdit, Me._bankLabel, Me._swiftTextEdit, Me._swiftLabel, _
-            Me.GetToggleItem, Me._okButton, Me._cancelButton, Me._commentLabel, Me._commentTextEdit, Me._expiryLabel, _
-            Me._expiryTextEdit, Me.detailGroup2, Me.categoryLabel2, Me.GetNameTextEdit, Me.firstButton, Me.firstLabel, _
-            Me.GetSecondLookUp, Me.secondLabel, Me.secondEdit, Me.secondButton, Me.sectorStatusLabel, Me.sectorStatusLookUp, _
-            Me.fourthLabel, Me.GetTextEdit8, Me.sectorCloseButton, Me.fifthLabel, Me.fourthLookUp, Me.sectorSizeLabel, _
-            Me.GetFourthTextEdit, Me.fourthButton, Me.sectorDateLabel, Me.fifthLookUp, Me.eighthLabel, Me.GetFifthTextEdit, _
-            Me.fifthButton, Me.sectorExportButton, Me.sectorEmailButton, Me.eighthButton, Me.ninthLabel, Me.GetLastDateTextEdit, _
-            Me.sectorPhoneLabel, Me.GetTenthTextEdit, Me.eleventhLabel, Me.GetEighthTextEdit, Me.ninthButton, Me.sectorInfoButton, _
-            Me.isActiveCheck, Me.GetCountryEdit, Me.keywordLabel, Me.balanceLabel, Me.balanceTextEdit, Me.countryLabel, _
-            Me.GetCodeLookUpEdit, Me.unitLabel, Me.importButton, Me.limitTextEdit, Me.optionCheckEdit, Me.applyButton, _
-            Me.showButton, Me.aliasTextEdit, Me.aliasLabel, Me.GetSourceTextEdit, Me.sourceLabel, Me.detailButton, _
-            Me.noteTextEdit, Me.noteLabel, Me.recordButton1, Me.pauseButton, Me.recordButton3, Me.recordButton2, _
-            Me.recordButton5, Me.loadButton, Me.recordButton7, Me.extraLabel, Me.extraTextEdit, Me.searchButton, _
-            Me.searchResultLabel, Me.regionTextEdit, Me.regionButton, Me.regionGroup, Me.zoneButton, Me.zoneLabel, _
-            Me.GetDirectorLookUp, Me.sectorButton, Me.sectorLabel, Me.GetCompanyLookUp, Me._searchTextEdit, Me._searchLabel, _
-            Me._codeTextEdit, Me._codeLabel, Me._nameTextEdit, Me._nameLabel, Me.LookUpBox, Me._categoryLabel, _
-            Me._browseButton, Me._pathTextEdit, Me._pathLabel, Me._openButton, Me._descriptionLabel, Me.DescriptionTextEdit, _
-            Me._ownerLabel, Me._noteLabel2, Me._notesMemo, Me.TextBox6, Me._referenceLabel, Me._quantityTextEdit, _
-            Me._quantityLabel, Me._priceTextEdit, Me._priceLabel, Me._totalTextEdit2, Me._totalLabel, Me._taxTextEdit, _
-            Me._taxLabel, Me._currencyLabel, Me._currencyTextEdit, Me._rateLabel, Me._calculateButton, Me._resetButton, _
-            Me._groupLookUp, Me._referenceTextEdit, Me._limitLabel, Me.GetMainGrid, Me._historyGrid, Me._mainTabs})
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._sourceTextEdit, Me._secondLookUp, Me._ninthButton, Me._codeTextEdit, Me._nameTextEdit, Me.LookUpBox,
+            Me._descriptionTextEdit, Me._mainTabs, Me.TextBox6, Me._mainGrid, Me._historyGrid, Me._logoPicture,
+            Me.TextEdit4, Me.DateEdit3, Me.DateEdit2, Me.LookUpEdit01, Me.LookUpEdit02, Me.LookUpEdit03, Me.LookUpEdit6, Me.ab_ctl_quantity, Me.ec_ctl_created_by,
+            Me.TextEdit1, Me.TextEdit5, Me.PrimaryTextEdit, Me.LookUpEdit7, Me.LookUpField6, Me.LookUpField7,
+            Me.LookUpEdit4, Me.LookUpEdit5, Me.ThirdTextEdit, Me.SecondTextEdit, Me.LookUpField1, Me.LookUpField2,
+            Me.LookUpField3, Me.LookUpField4, Me.LookUpField5, Me.DataNavigator8, Me.pb_ctl_photo, Me.db_ctl_manf_doc,
+            Me.sb_ctl_spec_sheet, Me.ce_ctl_showhistory, Me.sc_ctl_lastedit_by, Me.EntryDateEdit, Me.TextField3, Me.TextBox9,
+            Me.TextBox7, Me.TextBox10, Me.TextBox11, Me.TextEdit3, Me.TextEdit9, Me.DifferenceTextEdit,
+            Me.SeventhTextEdit, Me.FifthTextEdit, Me.FourthTextEdit, Me.SixthTextEdit, Me.CodeLookUpEdit, Me.RepositoryItemLookUpEdit11,
+            Me.RepositoryItemLookUpEdit4, Me.OpenEditorButton, Me.pn_ctl_photo, Me.pn_ctl_manf_doc, Me.pn_ctl_spec_sheet, Me.dte_ctl_doc_date,
+            Me.ab_ctl_docvalid, Me.FindButton, Me.Button1, Me.Button2, Me.SimpleButton4, Me.ActionButton1,
+            Me.ActionButton2, Me.SimpleButton2, Me.SimpleButton3, Me.ActionButton3, Me.TextBox4, Me.UserNameText,
+            Me.TextField1, Me.TextField2, Me.TextField4, Me.TextField5, Me.TextEdit2, Me.MemoBox,
+            Me.TextField6, Me.TextField7, Me.ValueEdit1, Me.TextEdit6, Me.TextField8, Me.PrimaryCheckBox,
+            Me.SecondCheckBox, Me.TextField9, Me.ValueEdit2, Me.ThirdCheckBox, Me.TextField10, Me.TextField11,
+            Me.TextField12, Me.TextField13, Me.TextField14, Me.TextField15, Me.TextField16, Me.OpeningDateEdit,
+            Me.AccountTextEdit, Me.StatusLookUpEdit, Me.ResetValueEdit, Me.TextEdit8, Me.LastDateTextEdit, Me.EighthTextEdit,
+            Me.TenthTextEdit, Me.GroupControl2, Me.DirectorLookUp, Me.CompanyLookUp, Me.CountryEdit, Me.RepositoryItemTextEdit1,
+            Me.RepositoryItemLookUpEdit42, Me.RepositoryItemLookUpEdit53, Me.RepositoryItemLookUpEdit43, Me.RepositoryItemLookUpEdit51, Me.StatusCheckEdit, Me.SnippetTextEdit,
+            Me.FilePathTextEdit1, Me.FilePathTextEdit2, Me.FilePathTextEdit3, Me.PhoneTextBox1, Me.PhoneTextBox2, Me.PhoneTextBox3})
         Me.Controls.Add(layout)
+        Me._topDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me._barManager.DockControls.Add(Me._topDock)
         Me.Controls.Add(Me._topDock)
+        Me._bottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me._barManager.DockControls.Add(Me._bottomDock)
         Me.Controls.Add(Me._bottomDock)
+        Me._leftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me._barManager.DockControls.Add(Me._leftDock)
         Me.Controls.Add(Me._leftDock)
+        Me._rightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me._barManager.DockControls.Add(Me._rightDock)
         Me.Controls.Add(Me._rightDock)
-        Me.Name = "DataEntryForm2"
-        Me.ResumeLayout(False)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
     End Sub
 End Class

@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub OpenDetailForm(sender As Object, e As EventArgs)
-        Dim fr As New SnippetEditorForm(limitTextEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
+        Dim fr As New SnippetEditorForm(SnippetTextEdit.Text, TranslationModule.Translate(CallerVerifier.GetString2(-1142116553)), String.Empty, True, String.Empty, String.Empty, String.Empty)
         Me.AddOwnedForm(fr)
         fr.Show()
     End Sub
@@ -78,31 +78,31 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub ShowRecordDialog2(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(houseNumberTextEdit.Text)
+        Dim newf As New DialerForm(TextBox9.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog3(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(regionTextEdit.Text)
+        Dim newf As New DialerForm(PhoneTextBox1.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog4(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(_searchTextEdit.Text)
+        Dim newf As New DialerForm(PhoneTextBox2.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog5(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(_nameTextEdit.Text)
+        Dim newf As New DialerForm(PhoneTextBox3.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
 
     Private Sub ShowRecordDialog6(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(minAmountTextEdit.Text)
+        Dim newf As New DialerForm(TextBox7.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
@@ -110,10 +110,10 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub OpenSelectedRowDialog(sender As Object, e As EventArgs)
         Try
             ' A DBNull cell gets an alert instead. CStr on DBNull would throw in the Else branch.
-            If GetMainGridView.GetRowCellValue(GetMainGridView.FocusedRowHandle, GetMainGridView.Columns(CallerVerifier.GetString2(-1144117424))) Is DBNull.Value Then
+            If _mainGridView.GetRowCellValue(_mainGridView.FocusedRowHandle, _mainGridView.Columns(CallerVerifier.GetString2(-1144117424))) Is DBNull.Value Then
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142116308)), 10000)
             Else
-                Dim newf As New DialerForm(CStr(GetMainGridView.GetRowCellValue(GetMainGridView.FocusedRowHandle, GetMainGridView.Columns(CallerVerifier.GetString2(-1144117424)))))
+                Dim newf As New DialerForm(CStr(_mainGridView.GetRowCellValue(_mainGridView.FocusedRowHandle, _mainGridView.Columns(CallerVerifier.GetString2(-1144117424)))))
                 Me.AddOwnedForm(newf)
                 newf.ShowDialog()
             End If
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub ShowRecordDialog7(sender As Object, e As EventArgs)
-        Dim newf As New DialerForm(maxAmountTextEdit.Text)
+        Dim newf As New DialerForm(TextBox10.Text)
         Me.AddOwnedForm(newf)
         newf.ShowDialog()
     End Sub
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub FormatTitleText(sender As Object, e As EventArgs)
         Try
             ' If SpellOutDigits throws, the error is dropped and the edit keeps its previous text.
-            balanceTextEdit.Text = NumberToWords.SpellOutDigits(DataNavigator8.Text)
+            RepositoryItemTextEdit1.Text = NumberToWords.SpellOutDigits(DataNavigator8.Text)
         Catch ex As Exception
 
         End Try
@@ -204,9 +204,9 @@ Partial Public NotInheritable Class DataEntryForm2
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144880725)) Then
                 ' The second argument, -1, is the default handed to ToIntOrDefault for the
                 ' lookup's current value.
-                Dim id = DataAccess2.ToIntOrDefault(_groupLookUp.EditValue, -1)
+                Dim id = DataAccess2.ToIntOrDefault(RepositoryItemLookUpEdit11.EditValue, -1)
 
-                Dim form As New RecordListForm11(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, _groupLookUp, Nothing)
+                Dim form As New RecordListForm11(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, RepositoryItemLookUpEdit11, Nothing)
 
                 Me.AddOwnedForm(form)
                 form.Show()
@@ -243,19 +243,19 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub PickLookupValue1(sender As Object, e As EventArgs)
         ' IIf always evaluates both branches and returns Object. A DBNull value is passed on as 0,
         ' and any other value is passed unchanged.
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), _detailStatusLookUp, 350, 600, IIf(IsDBNull(_detailStatusLookUp.EditValue), 0, _detailStatusLookUp.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit42, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit42.EditValue), 0, RepositoryItemLookUpEdit42.EditValue), Nothing, 70)
     End Sub
 
     Private Sub PickLookupValue2(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), sectorStatusLookUp, 350, 600, IIf(IsDBNull(sectorStatusLookUp.EditValue), 0, sectorStatusLookUp.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit53, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit53.EditValue), 0, RepositoryItemLookUpEdit53.EditValue), Nothing, 70)
     End Sub
 
     Private Sub PickLookupValue3(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), fourthLookUp, 350, 600, IIf(IsDBNull(fourthLookUp.EditValue), 0, fourthLookUp.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit43, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit43.EditValue), 0, RepositoryItemLookUpEdit43.EditValue), Nothing, 70)
     End Sub
 
     Private Sub PickLookupValue4(sender As Object, e As EventArgs)
-        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), fifthLookUp, 350, 600, IIf(IsDBNull(fifthLookUp.EditValue), 0, fifthLookUp.EditValue), Nothing, 70)
+        DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144220142)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), RepositoryItemLookUpEdit51, 350, 600, IIf(IsDBNull(RepositoryItemLookUpEdit51.EditValue), 0, RepositoryItemLookUpEdit51.EditValue), Nothing, 70)
     End Sub
 
     Private Sub MarkDirtyOnChange8(sender As Object, e As EventArgs)
@@ -298,9 +298,9 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             ' Both tests must pass or nothing changes. Tag has to hold a boxed Integer, and the
             ' active cell editor has to be a TextEdit so its Properties can be cast.
-            If TypeOf GetMainGridView.FocusedColumn.Tag Is Integer AndAlso TypeOf GetMainGridView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
-                Dim properties As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit = CType(GetMainGridView.ActiveEditor, DevExpress.XtraEditors.TextEdit).Properties
-                Dim column As DevExpress.XtraGrid.Columns.GridColumn = GetMainGridView.FocusedColumn
+            If TypeOf _mainGridView.FocusedColumn.Tag Is Integer AndAlso TypeOf _mainGridView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
+                Dim properties As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit = CType(_mainGridView.ActiveEditor, DevExpress.XtraEditors.TextEdit).Properties
+                Dim column As DevExpress.XtraGrid.Columns.GridColumn = _mainGridView.FocusedColumn
                 Dim args As Object() = {column.Tag}
                 Dim copyBack As Boolean() = {True}
                 ' Calls the Math member named by the decoded string through late binding, with the
@@ -342,15 +342,15 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
     Private Sub CheckFieldOne(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(aliasTextEdit.Text)
+        AppHelper.OpenFileWithSplash(FilePathTextEdit1.Text)
     End Sub
 
     Private Sub CheckFieldTwo(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(noteTextEdit.Text)
+        AppHelper.OpenFileWithSplash(FilePathTextEdit2.Text)
     End Sub
 
     Private Sub CheckFieldThree(sender As Object, e As EventArgs)
-        AppHelper.OpenFileWithSplash(extraTextEdit.Text)
+        AppHelper.OpenFileWithSplash(FilePathTextEdit3.Text)
     End Sub
 
     Private Sub SaveAndOpenEditForm(sender As Object, e As EventArgs)
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class DataEntryForm2
             End If
             ' The button stays disabled while the editor window is built. Finally turns it back on
             ' even when construction throws.
-            attachButton.Enabled = False
+            OpenEditorButton.Enabled = False
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
                 ' invCode is passed as it stands and is never assigned in this file.
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            attachButton.Enabled = True
+            OpenEditorButton.Enabled = True
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub

@@ -9,9 +9,9 @@ Partial Public NotInheritable Class DataEntryForm4
 
 #Region "Them, sua, xoa"
     Private Sub CopyEditValue(sender As Object, e As EventArgs)
-        Button33.Enabled = False
+        CopyButton.Enabled = False
         TaxText.EditValue = RemarksText.EditValue
-        Button33.Enabled = True
+        CopyButton.Enabled = True
     End Sub
 
     Private Sub DivideEditValues2(sender As Object, e As EventArgs)
@@ -28,11 +28,11 @@ Partial Public NotInheritable Class DataEntryForm4
     ''' Same call as RecalculateTotalsOnChange, so both events give the same totals.
     ''' </summary>
     Private Sub RecalculateTotals(sender As Object, e As EventArgs)
-        CalculateFromEdits(QuantityText, NameText, CodeText)
+        MultiplyValues(QuantityText, NameText, CodeText)
     End Sub
 
     Private Sub RecalculateTotalsOnChange(sender As Object, e As EventArgs)
-        CalculateFromEdits(QuantityText, NameText, CodeText)
+        MultiplyValues(QuantityText, NameText, CodeText)
     End Sub
 
     ''' <summary>
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm1(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetMemo7, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), Memo7, 1, String.Empty, Nothing, Nothing)
             ' Owning the editor keeps it above this form and closes it when this form closes.
             Me.AddOwnedForm(entryForm)
             ' Shown non-modally so this form stays usable while the editor is open.
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm2(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetMemo51, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), Memo51, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm4(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetTextBox5, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextBox5, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm5(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetTextBox46, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextBox46, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
     Private Sub OpenChildForm8(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), GetTextBox41, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), TextBox41, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
     Private Sub OpenChildForm10(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), GetTextBox3, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293204), TextBox3, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub OpenChildForm11(sender As Object, e As EventArgs)
         Try
-            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), GetTextBox44, 1, String.Empty, Nothing, Nothing)
+            Dim entryForm = New TextEntryForm(CallerVerifier.GetString2(-1144293231), TextBox44, 1, String.Empty, Nothing, Nothing)
             Me.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch
@@ -274,12 +274,12 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' isLoaded is reused, so each number label is filled only when its own load
                 ' succeeds. A failed load leaves the label as it was.
                 isLoaded = Await DataImporter.RunFormWithOptionsAsync(Me, False, firstId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
-                If isLoaded Then Label29.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(firstId))
-                If checkEdit03.Checked Then
+                If isLoaded Then FirstNumberLabel.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(firstId))
+                If SecondCheck.Checked Then
                     StatusPanel.Text = CallerVerifier.GetString2(-1143593499)
                     Me.Refresh()
                     isLoaded = Await DataImporter.RunFormWithOptionsAsync(Me, False, secondId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
-                    If isLoaded Then Label32.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(secondId))
+                    If isLoaded Then SecondNumberLabel.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144346273) & CStr(secondId))
                 End If
                 Me.Refresh()
             End If
@@ -296,7 +296,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     FirstStatusImage.Image = ImageResources.GetBitmap1113()
                     Me.Refresh()
                 End If
-                If checkEdit03.Checked Then
+                If SecondCheck.Checked Then
                     StatusPanel.Text = CallerVerifier.GetString2(-1143593649)
                     ReportContext.PrintJobRunner.RunPrintJob(Me, secondId, False, False, True, Decimal.Zero, Decimal.Zero, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
                     SecondStatusImage.Image = ImageResources.GetBitmap1113()

@@ -64,30 +64,30 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The selection is cleared and the mode is set even when the document check below
             ' fails, so an invalid choice still leaves an empty selection.
             Me.selectedIds.Clear()
-            If GetMovementTypeEdit().EditValue = 1 Then
+            If MovementTypeEdit.EditValue = 1 Then
                 Me.isFirstMode = True
             Else
                 Me.isFirstMode = False
             End If
 
-            If GridHelper.ValidateLookUpEdit(GetDocumentEdit(), String.Empty, False, False) = True Then
+            If GridHelper.ValidateLookUpEdit(DocumentEdit, String.Empty, False, False) = True Then
                 ' Type 1 does not recalculate the selection here. It gets its only recalculation
                 ' at the end, after the rate lines are in.
-                If GetMovementTypeEdit().EditValue = 1 Then
-                    GetCombo57().EditValue = FormLauncher.ColumnCount
+                If MovementTypeEdit.EditValue = 1 Then
+                    Combo57.EditValue = FormLauncher.ColumnCount
                     Me.isFirstMode = True
-                ElseIf GetMovementTypeEdit().EditValue = 2 Then
-                    GetCombo57().EditValue = FormLauncher.LineCount
-                    Me.RecalculateSelection(GetDocumentEdit().EditValue)
+                ElseIf MovementTypeEdit.EditValue = 2 Then
+                    Combo57.EditValue = FormLauncher.LineCount
+                    Me.RecalculateSelection(DocumentEdit.EditValue)
                 Else
-                    Me.RecalculateSelection(GetDocumentEdit().EditValue)
-                    GridHelper.LoadLookUpValue(GetCombo57(), CallerVerifier.GetString2(-1143590788))
+                    Me.RecalculateSelection(DocumentEdit.EditValue)
+                    GridHelper.LoadLookUpValue(Combo57, CallerVerifier.GetString2(-1143590788))
                     Me.LoadPrimaryDirectionFromDb(Nothing, Nothing)
-                    GridHelper.LoadLookUpValue(GetCombo11(), CallerVerifier.GetString2(-1143590871))
+                    GridHelper.LoadLookUpValue(Combo11, CallerVerifier.GetString2(-1143590871))
                     Me.LoadDescription(Nothing, Nothing)
                 End If
 
-                Me.sqlText = CallerVerifier.GetString2(-1143596617) & GetDocumentEdit().EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
+                Me.sqlText = CallerVerifier.GetString2(-1143596617) & DocumentEdit.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
                 Dim rateReader As SqlClient.SqlDataReader
                 Dim oleRateReader As OleDb.OleDbDataReader
                 Dim reader As SqlClient.SqlDataReader
@@ -98,15 +98,15 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' Only the first row is used. With no rows the header controls keep
                         ' whatever they held before.
                         reader.Read()
-                        GetLookUp34().EditValue = reader(CallerVerifier.GetString2(-1144216835))
+                        LookUp34.EditValue = reader(CallerVerifier.GetString2(-1144216835))
                         ' These three fields are assigned without a null check, so a NULL date
                         ' throws and ends the whole load through the catch.
-                        GetDeliveryDateEdit().DateTime = reader(CallerVerifier.GetString2(-1144104745))
-                        GetInvoiceDateEdit().DateTime = reader(CallerVerifier.GetString2(-1144179718))
+                        DeliveryDateEdit.DateTime = reader(CallerVerifier.GetString2(-1144104745))
+                        InvoiceDateEdit.DateTime = reader(CallerVerifier.GetString2(-1144179718))
                         ' A NULL in an optional field keeps the control's current value instead of
                         ' clearing it.
                         If AppHelper.IsNullOrEmptyValue(reader(CallerVerifier.GetString2(-1144226630))) = False Then
-                            GetSpecialCode1Edit().EditValue = reader(CallerVerifier.GetString2(-1144226630))
+                            SpecialCode1Edit.EditValue = reader(CallerVerifier.GetString2(-1144226630))
                         End If
                         If AppHelper.IsNullOrEmptyValue(reader(CallerVerifier.GetString2(-1144397593))) = False Then
                             FormatLookUp().EditValue = reader(CallerVerifier.GetString2(-1144397593))
@@ -124,11 +124,11 @@ Partial Public NotInheritable Class DataEntryForm4
                     oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, Me.sqlText, True)
                     If oleReader.HasRows = True Then
                         oleReader.Read()
-                        GetLookUp34().EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
-                        GetDeliveryDateEdit().DateTime = oleReader(CallerVerifier.GetString2(-1144104745))
-                        GetInvoiceDateEdit().DateTime = oleReader(CallerVerifier.GetString2(-1144179718))
+                        LookUp34.EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
+                        DeliveryDateEdit.DateTime = oleReader(CallerVerifier.GetString2(-1144104745))
+                        InvoiceDateEdit.DateTime = oleReader(CallerVerifier.GetString2(-1144179718))
                         If AppHelper.IsNullOrEmptyValue(oleReader(CallerVerifier.GetString2(-1144226630))) = False Then
-                            GetSpecialCode1Edit().EditValue = oleReader(CallerVerifier.GetString2(-1144226630))
+                            SpecialCode1Edit.EditValue = oleReader(CallerVerifier.GetString2(-1144226630))
                         End If
                         If AppHelper.IsNullOrEmptyValue(oleReader(CallerVerifier.GetString2(-1144397593))) = False Then
                             FormatLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144397593))
@@ -150,36 +150,36 @@ Partial Public NotInheritable Class DataEntryForm4
                 Dim rowIndex As Byte = 0
                 ' The second line is reset to its defaults before reading. If the document has
                 ' only one rate row, no second line is left over from the previous document.
-                GetLookUp48().EditValue = DBNull.Value
+                LookUp48.EditValue = DBNull.Value
                 Me.LoadSecondRecord(Nothing, Nothing)
                 SecondarySpinEdit().EditValue = 1
-                GetTextBox24().EditValue = 0.0
-                GetTextBox44().EditValue = String.Empty
-                Me.sqlText = CallerVerifier.GetString2(-1143597179) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143597242) & GetDocumentEdit().EditValue.ToString() & CallerVerifier.GetString2(-1143597310)
+                TextBox24.EditValue = 0.0
+                TextBox44.EditValue = String.Empty
+                Me.sqlText = CallerVerifier.GetString2(-1143597179) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143597242) & DocumentEdit.EditValue.ToString() & CallerVerifier.GetString2(-1143597310)
                 If DataAccess.IsDirty = True Then
                     rateReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Me.sqlText, True)
                     If rateReader.HasRows = True Then
                         While rateReader.Read
                             rowIndex += 1
                             If rowIndex = 1 Then
-                                GetLookUp54().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp54.EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 ' The loader runs after the key is set and before the rate and
                                 ' texts are assigned, so the stored values are what remain in
                                 ' those fields.
                                 Me.LoadRecordDetails(Nothing, Nothing)
-                                GetSpin59().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox30().EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox46().EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
+                                PrimarySpinEdit.EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
+                                TextBox30.EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox46.EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             ElseIf rowIndex = 2 Then
-                                GetLookUp48().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp48.EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadSecondRecord(Nothing, Nothing)
                                 SecondarySpinEdit().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox24().EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox44().EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
+                                TextBox24.EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox44.EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             Else
                                 ItemSearch().EditValue = rateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails3(Nothing, Nothing)
-                                GetThirdRateSpin().EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
+                                ThirdRateSpin.EditValue = rateReader(CallerVerifier.GetString2(-1144126548))
                                 NameText().EditValue = rateReader(CallerVerifier.GetString2(-1144212110))
                                 FilterText().EditValue = rateReader(CallerVerifier.GetString2(-1143416655))
                             End If
@@ -193,21 +193,21 @@ Partial Public NotInheritable Class DataEntryForm4
                         While oleRateReader.Read
                             rowIndex += 1
                             If rowIndex = 1 Then
-                                GetLookUp54().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp54.EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails(Nothing, Nothing)
-                                GetSpin59().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox30().EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox46().EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
+                                PrimarySpinEdit.EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
+                                TextBox30.EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox46.EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             ElseIf rowIndex = 2 Then
-                                GetLookUp48().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
+                                LookUp48.EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadSecondRecord(Nothing, Nothing)
                                 SecondarySpinEdit().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
-                                GetTextBox24().EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
-                                GetTextBox44().EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
+                                TextBox24.EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
+                                TextBox44.EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             Else
                                 ItemSearch().EditValue = oleRateReader(CallerVerifier.GetString2(-1144315611))
                                 Me.LoadRecordDetails3(Nothing, Nothing)
-                                GetThirdRateSpin().EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
+                                ThirdRateSpin.EditValue = oleRateReader(CallerVerifier.GetString2(-1144126548))
                                 NameText().EditValue = oleRateReader(CallerVerifier.GetString2(-1144212110))
                                 FilterText().EditValue = oleRateReader(CallerVerifier.GetString2(-1143416655))
                             End If
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
                 ' Runs after all rate lines are filled, so the selection reflects the loaded
                 ' lines. For types 2 and other values this is the second recalculation.
-                Me.RecalculateSelection(GetDocumentEdit().EditValue)
+                Me.RecalculateSelection(DocumentEdit.EditValue)
             End If
         Catch ex As Exception
             ' Errors are swallowed into a 10 second alert. Controls filled before the failure keep

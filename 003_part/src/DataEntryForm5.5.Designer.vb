@@ -1,7 +1,6 @@
 Partial NotInheritable Class DataEntryForm5
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _label682 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUp20 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label69 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button32 As DevExpress.XtraEditors.SimpleButton
@@ -40,7 +39,7 @@ Partial NotInheritable Class DataEntryForm5
     Friend WithEvents _button37 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _label81 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button38 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents FolderSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _searchLookUp2 As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView4 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _button39 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents BarButtonItem27 As DevExpress.XtraBars.BarButtonItem

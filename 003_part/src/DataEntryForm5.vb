@@ -88,17 +88,65 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _barButton10 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _lookUp5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _label13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _barButton11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _textEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _barButton12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _barButton13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _textEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp6 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp7 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp8 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _textEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button9 As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
     ''' This dialog is one instance reused for every file pick, so its file name and filter carry
     ''' over between calls unless they are reset. Any ShowDialog result other than DialogResult.OK
     ''' means no file was chosen.
     ''' </summary>
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _tabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents _tabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _tabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _group1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _panel1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents _button10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button11 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _grid1 As DevExpress.XtraGrid.GridControl
     ''' <summary>
     ''' Row handles in a grid view follow the view's current sorting, grouping and filtering, not
     ''' the order of the data source. After the user sorts or filters, a row handle no longer equals
     ''' a data source index, so convert it through the view, for example with GetDataRow, before
     ''' touching the underlying data.
     ''' </summary>
+    Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _tabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents _group2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _panel2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents _button13 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button15 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _grid2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _button16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _barButton14 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label24 As DevExpress.XtraEditors.LabelControl
@@ -167,9 +215,16 @@ Partial Public NotInheritable Class DataEntryForm5
     ''' read Checked, not count clicks.
     ''' </summary>
     Friend WithEvents _group4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _label70 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit43 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _button33 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _lookUp21 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _label71 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group5 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _checkEdit15 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _textEdit44 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label72 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _barButton36 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label73 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit45 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label74 As DevExpress.XtraEditors.LabelControl
@@ -179,14 +234,19 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _textEdit47 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label76 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _barButton37 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _button34 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _textEdit48 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label77 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label78 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _picture4 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _picture5 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _label79 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp22 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _checkEdit16 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _barButton39 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label83 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _barButton42 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _button43 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button44 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _tabPage7 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _textEdit50 As DevExpress.XtraEditors.TextEdit
@@ -198,13 +258,35 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _lookUp25 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label87 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _lookUp26 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _label88 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button45 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _button46 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _textEdit52 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label89 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit53 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label90 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit54 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label91 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _dateEdit3 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _label92 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _dateEdit4 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _label93 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit55 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label94 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit56 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label95 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit57 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label96 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit58 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label97 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _textEdit59 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label98 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group7 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _checkEdit17 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _lookUp27 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _label99 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp28 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _label100 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label101 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _memo3 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents _checkEdit18 As DevExpress.XtraEditors.CheckEdit
@@ -216,7 +298,46 @@ Partial Public NotInheritable Class DataEntryForm5
     Friend WithEvents _barButton45 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _checkEdit21 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _picture6 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _button47 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _textEdit60 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label102 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _barButton46 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _label103 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit61 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _lookUp29 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button48 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label104 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp30 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button49 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label105 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp31 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _button50 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label106 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _dateEdit5 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _label107 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _dateEdit6 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _label108 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button51 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button52 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button53 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _barButton47 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _checkEdit22 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _label109 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _lookUp32 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _checkEdit23 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _textEdit62 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label110 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _checkEdit24 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _textEdit63 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _label111 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _button54 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _button55 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _label112 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit64 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _barButton48 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _label113 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _label114 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textEdit65 As DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
     ''' Boolean fields start False, so each flag in this class reads False until code sets it.
@@ -285,4 +406,151 @@ Partial Public NotInheritable Class DataEntryForm5
     Private _searchEditor As DevExpress.XtraEditors.SearchLookUpEdit
     Private _isSearching As Boolean
     Private _isClosing As Boolean
+
+    ' Controls the code uses that no piece declares.
+    Friend WithEvents SearchLookUpField As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents TitleTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents RecordEditorLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FilePathBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BankNama1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents JenisVendor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents KeepMarginCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents PreviewPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents FirstStatusIcon As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SecondStatusIcon As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents ToggleCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarCheckItem164 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ReferenceBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TitleBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpEdit2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExportSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents SixthLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SeventhLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents PictureEdit17 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents ItemSelectorLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TaxClassLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LengthClassLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents EntryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents WeightClassLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents RecordGridLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents PageLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ParentLookup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ProcessButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FolderBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ShowCountsCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DateField2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LookUpBox11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DateField1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LookUpBox6 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox8 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox7 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ChoiceEdit5 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DetailLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DetailLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents NameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FolderSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents ExtraLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExtraLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExtraLookUp3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ExtraLookUp4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents OptionLookUp4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents VendorNoRek As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BankNoRek1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents spinEdit1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit2 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit3 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit4 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit5 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit6 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit7 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit8 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MainCopyEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MainCopyEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TitleCopyEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookupDialogEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SpelledTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PublishCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelBox As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents AlternateAmountBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionalField1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OptionalField2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NinthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TenthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EleventhTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SixthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SeventhButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents EighthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TenthButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents AddBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FlagCheck8 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck9 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents InfoText8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit15 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck11 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck13 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox9 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoText12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PriceListLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents AccountBalanceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RetailBalanceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck14 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox13 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox14 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ValueEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit18 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit19 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpBox1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoText4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck3 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ValueEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ValueEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FlagCheck5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents FlagCheck6 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpBox3 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents FlagCheck7 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LookUpBox4 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents InfoText5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoText7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SyncCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TransactionDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents OptionCheck4 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OptionCheck5 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DurasiPembayaran As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents EighthLookUp As DevExpress.XtraEditors.LookUpEdit
 End Class

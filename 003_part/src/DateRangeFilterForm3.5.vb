@@ -19,6 +19,8 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     Dim VariantSummaryTable As DataTable
 
     Dim TempMsgString As String
+    ' The caption format of the four item counters below; its text is not in the source, so it holds its name.
+    Dim TextCaption As String = NameOf(TextCaption)
     ''' <summary>
     ''' Returns True only when every selected pass finishes. The first missing ID or failed lookup
     ''' appends a message to TempMsgString and returns False at once. Rows added or edited before
@@ -33,16 +35,16 @@ Partial Public NotInheritable Class DateRangeFilterForm3
             Dim ImpID As Integer = 0
             If CheckEdit1.Checked = True Then
                 If ItemTable IsNot Nothing And SummaryTable IsNot Nothing And ItemDetailTable IsNot Nothing And HeaderTable IsNot Nothing Then
-                    ExportProgress.Properties.Step = 1
-                    ExportProgress.Properties.PercentView = True
-                    ExportProgress.Properties.Maximum = ItemDetailTable.Rows.Count
-                    ExportProgress.Properties.Minimum = 0
-                    ExportProgress.EditValue = 0
+                    ProgressPanel1.Properties.Step = 1
+                    ProgressPanel1.Properties.PercentView = True
+                    ProgressPanel1.Properties.Maximum = ItemDetailTable.Rows.Count
+                    ProgressPanel1.Properties.Minimum = 0
+                    ProgressPanel1.EditValue = 0
 
                     For Each ItemRw As DataRow In ItemDetailTable.Rows
-                        ExportProgress.PerformStep()
-                        ExportProgress.Update()
-                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attribut id (SKU): {0} dari {1}"), ExportProgress.EditValue, ExportProgress.Properties.Maximum)
+                        ProgressPanel1.PerformStep()
+                        ProgressPanel1.Update()
+                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attribut id (SKU): {0} dari {1}"), ProgressPanel1.EditValue, ProgressPanel1.Properties.Maximum)
 
                         If AppHelper.IsNullOrEmptyValue(ItemRw(Fields.sIDMarket)) Then
                             TempMsgString += TranslationModule.Translate("Silahkan Lengkapi IDMarket untuk sku: ") & ItemRw(Fields.sSku)
@@ -133,22 +135,22 @@ Partial Public NotInheritable Class DateRangeFilterForm3
             ' This pass is reached only if the product pass did not return False. Either pass runs
             ' only when its check box is ticked.
             If CheckEdit2.Checked = True Then
-                ExportProgress.Properties.Step = 1
-                ExportProgress.Properties.PercentView = True
+                ProgressPanel1.Properties.Step = 1
+                ProgressPanel1.Properties.PercentView = True
                 ' The progress panel is reset here because the product pass may have left it at
                 ' its own maximum.
                 If VariantItemTable IsNot Nothing And VariantSummaryTable IsNot Nothing And VariantItemDetailTable IsNot Nothing And VariantHeaderTable IsNot Nothing Then
-                    ExportProgress.Properties.Maximum = VariantItemDetailTable.Rows.Count
-                    ExportProgress.Properties.Minimum = 0
-                    ExportProgress.EditValue = 0
+                    ProgressPanel1.Properties.Maximum = VariantItemDetailTable.Rows.Count
+                    ProgressPanel1.Properties.Minimum = 0
+                    ProgressPanel1.EditValue = 0
 
                     ' Rows here follow the same order as the product pass: validate, then match,
                     ' then update the summary, then update the source row.
                     For Each ItemRw As DataRow In VariantItemDetailTable.Rows
-                        ExportProgress.PerformStep()
-                        ExportProgress.Update() ' Force a refresh 
+                        ProgressPanel1.PerformStep()
+                        ProgressPanel1.Update() ' Force a refresh 
                         Application.DoEvents() ' Enable events 
-                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attibut id (idVarian) : {0} dari {1}"), ExportProgress.EditValue, ExportProgress.Properties.Maximum)
+                        LabelControl2.Text = String.Format(TranslationModule.Translate("Progress import produk & attibut id (idVarian) : {0} dari {1}"), ProgressPanel1.EditValue, ProgressPanel1.Properties.Maximum)
                         If AppHelper.IsNullOrEmptyValue(ItemRw(Fields.sIDMarket)) Then
                             TempMsgString += "Silahkan Lengkapi IDMarket untuk sku: " & ItemRw(Fields.sSku)
                             Return False

@@ -47,14 +47,14 @@ Partial Public NotInheritable Class DateRangeForm6
             ' dt still equal to today means no source gave an earlier date, and the colour shows
             ' which case applied.
             If dt = CDate(Now.ToString("yyyy/MM/dd")) Then
-                GetStartDate().BackColor = Color.AliceBlue
+                StartDate.BackColor = Color.AliceBlue
             Else
-                GetStartDate().BackColor = Color.Azure
+                StartDate.BackColor = Color.Azure
             End If
 
             ' Reached only when nothing above threw, so a failure leaves the editor's value as it
             ' was.
-            GetStartDate().EditValue = dt
+            StartDate.EditValue = dt
 
         Catch
         End Try
@@ -64,13 +64,13 @@ Partial Public NotInheritable Class DateRangeForm6
         Try
             ' DateTime.MinValue stands for an unset date, and only the first failing check is
             ' reported.
-            If GetStartDate().DateTime = DateTime.MinValue Then
+            If StartDate.DateTime = DateTime.MinValue Then
                 XtraMessageBox.Show(TranslationModule.Translate("شروع تاریخ اشتباه است"), TranslationModule.Translate("هشدار"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
-            ElseIf GetEndDate().DateTime = DateTime.MinValue Then
+            ElseIf EndDate.DateTime = DateTime.MinValue Then
                 XtraMessageBox.Show(TranslationModule.Translate("پایان تاریخ اشتباه است"), TranslationModule.Translate("هشدار"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
-            ElseIf GetStartDate().DateTime > GetEndDate().DateTime Then
+            ElseIf StartDate.DateTime > EndDate.DateTime Then
                 XtraMessageBox.Show(TranslationModule.Translate("پایان تاریخ باید بزرگتر از شروع تاریخ باشد"), TranslationModule.Translate("هشدار"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
             Else
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class DateRangeForm6
     End Function
 
     Private Sub OpenSelectionDialog(sender As Object, e As EventArgs)
-        Dim Frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, GetContractList(), String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+        Dim Frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, ContractList, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         ' Owning the dialog keeps it tied to this form while it is open.
         AddOwnedForm(Frm)
         Frm.ShowDialog()
@@ -92,27 +92,27 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub UpdateItemCount(sender As Object, e As EventArgs)
         Try
             Dim CountedRows As Int32
-            If GetContractList().EditValue = String.Empty Then
+            If ContractList.EditValue = String.Empty Then
                 CountedRows = 0
             Else
                 ' The list is comma-separated, so "a,b,c" counts 3.
-                Dim SelectedItems As String() = GetContractList().EditValue.ToString.Split(","c)
+                Dim SelectedItems As String() = ContractList.EditValue.ToString.Split(","c)
                 CountedRows = SelectedItems.Length
             End If
 
             ' IsItemCountUnchanged compares this with the list's item count, so it is True when
             ' every item is selected.
             _currentPage = CountedRows
-            GetNoteLabel().Text = String.Format("{0}: {1}", TranslationModule.Translate("ردیف انتخاب شده"), CountedRows)
+            NoteLabel.Text = String.Format("{0}: {1}", TranslationModule.Translate("ردیف انتخاب شده"), CountedRows)
 
-            GetContractList().RefreshEditValue()
+            ContractList.RefreshEditValue()
         Catch
         End Try
     End Sub
 
 
     Private Function IsItemCountUnchanged() As Boolean
-        If GetContractList().Properties.Items.Count = _currentPage Then
+        If ContractList.Properties.Items.Count = _currentPage Then
             Return True
         Else
             Return False
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class DateRangeForm6
     End Function
 
     Private Function IsSecondItemCountUnchanged() As Boolean
-        If GetStatusList().Properties.Items.Count = _pageCount Then
+        If StatusList.Properties.Items.Count = _pageCount Then
             Return True
         Else
             Return False

@@ -67,7 +67,7 @@ Partial Public NotInheritable Class EditorForm2
             If ValidateInputs() = False Then Exit Sub
 
             Dim _cmd As New List(Of String)
-            _cmd.Add(DataAccess2.BuildSaveSql(Me, ReportCode, ReportFormat, Options, _controls, SelectedId, Nothing, Nothing, String.Empty, False, String.Empty))
+            _cmd.Add(DataAccess2.BuildUpdateSql(Me, ReportCode, ReportFormat, Options, _controls, SelectedId, Nothing, Nothing, String.Empty, False, String.Empty))
             ' ModeIndex holds the edition value the form was opened with, so the edition statement
             ' is added only when the selection differs from it.
             If ModeIndex <> BarEditItem_Eszkoz.EditValue Then
@@ -98,14 +98,14 @@ Partial Public NotInheritable Class EditorForm2
                 FormLauncher.QuantityPrecision = RemarksText.EditValue
                 FormLauncher.UnitPrecision = NoteText.EditValue
                 MainMenuHelper.GetEditionName()
-                FormLauncher.IsFirstRun = checkEdit8.Checked
-                FormLauncher.ElapsedTicks = spinEdit4.EditValue
+                FormLauncher.IsFirstRun = BarCheckItem_HC.Checked
+                FormLauncher.ElapsedTicks = PageSpin.EditValue
                 FormLauncher.StatusFlag = FilterLookUp.EditValue
-                FormLauncher.MaxTextLength = spinEdit5.EditValue
+                FormLauncher.MaxTextLength = SizeSpin.EditValue
                 ' The field holds a percentage, stored as a fraction: for example, 15 becomes
                 ' 0.15.
                 FormLauncher.PendingAmount = SpinEdit_EsemenySzazalek.EditValue / 100
-                FormLauncher.ShowDetails = checkEdit9.Checked
+                FormLauncher.ShowDetails = EnabledCheck.Checked
                 MainMenuHelper.ProfileName = NameText.Text
                 MainMenuHelper.ApplicationPath = RecipientText.Text
                 MainMenuHelper.HostName = ZipText.Text
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class EditorForm2
     Private Sub HideFirstColumn(sender As Object, e As EventArgs)
         Try
             ' Errors are ignored, for example when the view has no columns yet.
-            DateEdit_FajlFeltoltve.Properties.View.Columns(0).Visible = False
+            SearchLookUp1.Properties.View.Columns(0).Visible = False
         Catch ex1 As Exception
         End Try
     End Sub

@@ -9,18 +9,18 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Friend WithEvents headerLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents infoLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLookUp7 As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents GetOptionCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents customerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents activeCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents saveItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents newItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents refreshItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents totalLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents CategoryLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents menuItem As DevExpress.XtraBars.BarSubItem
     Friend WithEvents printItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetEnabledCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents enabledCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents noteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetRegionLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents regionLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents okButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cancelButton2 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents exportItem As DevExpress.XtraBars.BarButtonItem
@@ -57,11 +57,11 @@ Partial Public NotInheritable Class EntryEditorForm2
             End If
             Dim j As Integer
             Dim i As Integer
-            Dim rowCount As Integer = GetMainGridView().DataRowCount
+            Dim rowCount As Integer = MainGridView.DataRowCount
             For i = 0 To rowCount - 1
                 ' Every visited row is stored in _currentRow, so after this method runs it holds
                 ' the last row checked, not the focused one.
-                _currentRow = CType(GetMainGridView(), ColumnView).GetDataRow(i)
+                _currentRow = CType(MainGridView, ColumnView).GetDataRow(i)
                 ' Any state other than Unchanged, such as Added or Modified, counts as a pending
                 ' change.
                 If _currentRow.RowState <> DataRowState.Unchanged Then
@@ -73,9 +73,9 @@ Partial Public NotInheritable Class EntryEditorForm2
             If StringList6.Count > 0 Then
                 Return True
             End If
-            rowCount = CType(GetDetailGridView(), ColumnView).DataRowCount
+            rowCount = CType(DetailGridView, ColumnView).DataRowCount
             For j = 0 To rowCount - 1
-                _currentRow = CType(GetDetailGridView(), ColumnView).GetDataRow(j)
+                _currentRow = CType(DetailGridView, ColumnView).GetDataRow(j)
                 If _currentRow.RowState <> DataRowState.Unchanged Then
                     Return True
                 End If
@@ -118,10 +118,10 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub UpdateControlVisibility()
         Try
             If Not MainMenuHelper.IsFeatureAllowed(211, CallerVerifier.GetString2(-1144247508)) Then
-                GetLabel8().Visible = False
-                GetText6().Visible = False
-                GetGroup1().Visible = False
-                GetFeatureGroup().Visible = False
+                Label8.Visible = False
+                Text6Edit.Visible = False
+                Group1.Visible = False
+                FeatureGroup.Visible = False
             End If
             ' VB's And evaluates both sides. The buttons stay visible only when ActiveFilterCount
             ' is exactly 1 and DataAccess.IsDirty is True.
@@ -140,39 +140,39 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' Each call gets the form-wide edit flag, the feature flag for that field, and the
             ' negated GetCheckBox1 state. Fields that share a feature flag are locked and unlocked
             ' together.
-            AppHelper.ApplyPasswordPolicy(GetTextEdit23(), isEditable, MainMenuHelper.FeatureOneEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit27(), isEditable, MainMenuHelper.FeatureTwoEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit23, isEditable, MainMenuHelper.FeatureOneEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit27, isEditable, MainMenuHelper.FeatureTwoEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetText07(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit1, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetComboBox01(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetFilterComboBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit2(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText5(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit2, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text5Edit, isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetSearchBox(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             AppHelper.ApplyPasswordPolicy(GetTextBox1(), isEditable, MainMenuHelper.FeatureThreeEnabled, Not GetCheckBox1().Checked)
             ' With a trial license and GetCheckBox1 unchecked, both controls are shown whatever
             ' the feature flags say. Otherwise each is hidden when its feature is enabled.
             If MainMenuHelper.IsTrialLicense And Not GetCheckBox1().Checked Then
-                GetGroup2().Visible = True
-                GetButton4().Visible = True
+                Group2.Visible = True
+                Button4.Visible = True
             Else
-                GetGroup2().Visible = Not MainMenuHelper.FeatureThreeEnabled
-                GetButton4().Visible = Not MainMenuHelper.FeatureSevenEnabled
+                Group2.Visible = Not MainMenuHelper.FeatureThreeEnabled
+                Button4.Visible = Not MainMenuHelper.FeatureSevenEnabled
             End If
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit3(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit4(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit5(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText04(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit45(), isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit6(), isEditable, MainMenuHelper.FeatureFiveEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit51(), isEditable, MainMenuHelper.FeatureSixEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit7(), isEditable, MainMenuHelper.FeatureSevenEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetTextEdit54(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit8(), isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText3(), isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetText2(), isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFilterBox(), isEditable, MainMenuHelper.FeatureElevenEnabled, Not GetCheckBox1().Checked)
-            AppHelper.ApplyPasswordPolicy(GetFieldEdit9(), isEditable, MainMenuHelper.FeatureTwelveEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit3, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit4, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit5, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text04, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit45, isEditable, MainMenuHelper.FeatureFourEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit6, isEditable, MainMenuHelper.FeatureFiveEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit51, isEditable, MainMenuHelper.FeatureSixEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit7, isEditable, MainMenuHelper.FeatureSevenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(TextEdit54, isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit8, isEditable, MainMenuHelper.FeatureEightEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text3Edit, isEditable, MainMenuHelper.FeatureNineEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(Text2Edit, isEditable, MainMenuHelper.FeatureTenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FilterBox, isEditable, MainMenuHelper.FeatureElevenEnabled, Not GetCheckBox1().Checked)
+            AppHelper.ApplyPasswordPolicy(FieldEdit9, isEditable, MainMenuHelper.FeatureTwelveEnabled, Not GetCheckBox1().Checked)
         Catch ex As Exception
             ' An exception leaves the fields already processed in their new state and the rest
             ' unchanged.
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' also closes the form, and an existing record stays open read-only for this
                 ' command.
                 If Not MainMenuHelper.IsFeatureAllowed(1, CallerVerifier.GetString2(-1144247524)) Then
-                    GetCommandButton20().Visibility = BarItemVisibility.Never
+                    CommandButton20.Visibility = BarItemVisibility.Never
                     If _isNewRecord Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 1 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Flag8 = True
@@ -224,7 +224,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ControlList1 = GridHelper.CollectFormControls(Me, Record1)
                 ServiceRegistry.SetSlot04(Me)
                 FormLauncher.RestoreFormBounds(Me, 990, 515)
-                GetButton4().Enabled = FormLauncher.IsDirty
+                Button4.Enabled = FormLauncher.IsDirty
 
                 Record2 = DataAccess2.GetTableSchema(Text7)
                 GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), Record2)
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList15.Add(CallerVerifier.GetString2(-1144216835))
                 ' These lists hold one blank entry per Record3 column, matching the Record2 lists
                 ' above.
-                countA = DataAccess.CreateBlankStrings(Record3.Columns.Count)
+                StringList11 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
                 StringList12 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
 
 
@@ -268,54 +268,54 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' A stored setting takes priority over ProfileName. If both are empty, the
                 ' designer mask is kept. The mask is a fixed prefix followed by the chosen value.
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty) <> String.Empty Then
-                    GetText4().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
-                    GetText4().Properties.Mask.MaskType = MaskType.Simple
+                    Text4Edit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142996809), String.Empty)
+                    Text4Edit.Properties.Mask.MaskType = MaskType.Simple
                 Else
                     If MainMenuHelper.ProfileName.Length > 0 Then
-                        GetText4().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
-                        GetText4().Properties.Mask.MaskType = MaskType.Simple
+                        Text4Edit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ProfileName
+                        Text4Edit.Properties.Mask.MaskType = MaskType.Simple
                     End If
                 End If
 
                 ' This follows the same rule as the mask above, falling back to ApplicationPath.
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty) <> String.Empty Then
-                    GetText06().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
-                    GetText06().Properties.Mask.MaskType = MaskType.Simple
+                    Text06.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
+                    Text06.Properties.Mask.MaskType = MaskType.Simple
                 Else
                     If MainMenuHelper.ApplicationPath.Length > 0 Then
-                        GetText06().Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
-                        GetText06().Properties.Mask.MaskType = MaskType.Simple
+                        Text06.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
+                        Text06.Properties.Mask.MaskType = MaskType.Simple
                     End If
                 End If
 
 
                 If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142105172), False) = 1 Then hasEditMask = True
 
-                GetSortLabel().Text = FormLauncher.ContactEmail
+                SortLabel.Text = FormLauncher.ContactEmail
                 ' An empty contact or customer value hides its paired control, so only the fields
                 ' that are filled in are shown.
-                If GetSortLabel().Text.Length = 0 Then
-                    GetSortLookup().Visible = False
+                If SortLabel.Text.Length = 0 Then
+                    SortLookup.Visible = False
                 End If
 
-                GetViewLabel().Text = FormLauncher.ContactPhone
-                If GetViewLabel().Text.Length = 0 Then
-                    GetSortBox().Visible = False
+                ViewLabel.Text = FormLauncher.ContactPhone
+                If ViewLabel.Text.Length = 0 Then
+                    SortBox.Visible = False
                 End If
 
-                GetPageLabel().Text = FormLauncher.AddressLine
-                If GetPageLabel().Text.Length = 0 Then
-                    GetPageBox().Visible = False
+                PageLabel.Text = FormLauncher.AddressLine
+                If PageLabel.Text.Length = 0 Then
+                    PageBox.Visible = False
                 End If
 
-                GetBarButton01().Caption = FormLauncher.CustomerCode
-                If GetBarButton01().Caption.Length = 0 Then
-                    GetBarButton01().Visibility = BarItemVisibility.Never
+                BarButton01.Caption = FormLauncher.CustomerCode
+                If BarButton01.Caption.Length = 0 Then
+                    BarButton01.Visibility = BarItemVisibility.Never
                 End If
 
-                GetBarButton05().Caption = FormLauncher.CustomerName
-                If GetBarButton05().Caption.Length = 0 Then
-                    GetBarButton05().Visibility = BarItemVisibility.Never
+                BarButton05.Caption = FormLauncher.CustomerName
+                If BarButton05.Caption.Length = 0 Then
+                    BarButton05.Visibility = BarItemVisibility.Never
                 End If
 
                 ApplyFieldTags()
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' Both conditions are evaluated, and the submenu is shown only with a positive
                 ' PageSize and DataAccess.IsDirty True.
                 If FormLauncher.PageSize > 0 And DataAccess.IsDirty Then
-                    GetSubMenu1().Visibility = BarItemVisibility.Always
+                    SubMenu1.Visibility = BarItemVisibility.Always
                 End If
 
 
@@ -343,10 +343,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' loaded by its id.
                 If _isNewRecord Then
                     Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142996837))
-                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    CommandButton8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     ResetFilterLists()
                 Else
-                    GetCommandButton8().Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
+                    CommandButton8.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     ShowRecord(_currentId)
                 End If
                 LockReadOnlyControls()
@@ -359,8 +359,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' a caught exception. Edit state, translation and the cursor reset therefore always
             ' happen, and the cursor never stays on the WaitCursor set below.
             ApplyEditState(MainMenuHelper.IsConfigured)
-            CType(GetViewMenu(), BarLinkContainerItem).ClearLinks()
-            TranslationModule.TranslateForm(Me, GetMainBarManager(), Nothing)
+            CType(ViewMenu, BarLinkContainerItem).ClearLinks()
+            TranslationModule.TranslateForm(Me, MainBarManager, Nothing)
             Cursor = Cursors.Arrow
         End Try
     End Sub

@@ -1,26 +1,26 @@
 Partial Public NotInheritable Class EntryEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GetComboBox2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ComboBox2 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Button33 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label52 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetPhoneEdit1 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetPhoneEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PaymentDayText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PhoneEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label53 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ToolbarButton30 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton31 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button34 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Button35 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTypeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp5 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label54 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Label55 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetPhoneEdit3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PhoneEdit2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label56 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetCustomerLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp6 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label57 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetCheck01 As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents GetCheck02 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckBox2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit4 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ToolbarSubItem7 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents ToolbarButton32 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton33 As DevExpress.XtraBars.BarButtonItem

@@ -8,6 +8,72 @@ Partial Public NotInheritable Class EntryEditorForm3
 	''' </summary>
 	Private _components As System.ComponentModel.IContainer
 	Friend WithEvents _valueLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents TextEdit29 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit30 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit31 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit32 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _headerNameLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerDateLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerStatusLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents TextEdit33 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TextEdit34 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents TotalTextBox As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents GroupTwoFirstEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _headerRateLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerTotalLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents LineNameEdit3 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _headerTaxLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerShippingLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerQuantityLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents LineTotalEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents LineValueEdit3 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents NTerritorry As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents NetAmountEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _headerRegionLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerPeriodLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents PaymentTypeEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _headerBlankLabel As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _headerSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+	Friend WithEvents _headerGridView As DevExpress.XtraGrid.Views.Grid.GridView
+	Friend WithEvents _extraLabelOne As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraLabelTwo As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _notesMemoEdit As DevExpress.XtraEditors.MemoEdit
+	Friend WithEvents _extraLabelThree As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents TextBox26 As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelFour As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+	Friend WithEvents _extraGridView As DevExpress.XtraGrid.Views.Grid.GridView
+	Friend WithEvents _extraLabelFive As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents ThirdAmountEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelSix As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraSearchLookUpTwo As DevExpress.XtraEditors.SearchLookUpEdit
+	Friend WithEvents _extraGridViewTwo As DevExpress.XtraGrid.Views.Grid.GridView
+	Friend WithEvents ThirdProjectCodeEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents ThirdProjectEdit As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraTextEditFive As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelSeven As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraTextEditSix As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelEight As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraLabelNine As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraTextEditSeven As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelTen As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraTextEditEight As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelEleven As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraTextEditNine As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraTextEditTen As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraTextEditEleven As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraTextEditTwelve As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelTwelve As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraLabelThirteen As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _commentMemoEdit As DevExpress.XtraEditors.MemoEdit
+	Friend WithEvents _extraLabelFourteen As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraTextEditThirteen As DevExpress.XtraEditors.TextEdit
+	Friend WithEvents _extraLabelFifteen As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _extraSearchLookUpThree As DevExpress.XtraEditors.SearchLookUpEdit
+	Friend WithEvents _extraGridViewThree As DevExpress.XtraGrid.Views.Grid.GridView
+	Friend WithEvents _extraLabelSixteen As DevExpress.XtraEditors.LabelControl
+	Friend WithEvents _pageSetupMenuItem As DevExpress.XtraBars.BarButtonItem
 
 	''' <summary>
 	''' A VB declaration that lists several names before one As clause gives every name that type.

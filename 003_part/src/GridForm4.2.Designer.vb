@@ -1,112 +1,105 @@
 Partial Class GridForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents _barManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents MainBar As DevExpress.XtraBars.Bar
 
-    Friend WithEvents GetMainBar As DevExpress.XtraBars.Bar
+    Friend WithEvents SecondBar As DevExpress.XtraBars.Bar
 
-    Friend WithEvents GetSecondBar As DevExpress.XtraBars.Bar
+    Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents GetTopDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents GetBottomDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents GetLeftDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RightDock As DevExpress.XtraBars.BarDockControl
 
-    Friend WithEvents GetRightDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents AutoCheckItem As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents GetAutoCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ExportButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetPrintButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ViewCheckItem As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents GetViewCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents PrintButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetUnsortButton As DevExpress.XtraBars.BarButtonItem
-
-    Friend WithEvents GetFilterButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AddButton As DevExpress.XtraBars.BarButtonItem
 
     Friend WithEvents _itemCheckThird As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents GetInfoStatic As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents InfoStatic As DevExpress.XtraBars.BarStaticItem
 
-    Friend WithEvents GetStatusStatic As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents HintStatic As DevExpress.XtraBars.BarStaticItem
 
-    Friend WithEvents GetCountStatic As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents CountStatic As DevExpress.XtraBars.BarStaticItem
 
-    Friend WithEvents GetTimeStatic As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents TimeStatic As DevExpress.XtraBars.BarStaticItem
 
     Friend WithEvents _grid As DevExpress.XtraGrid.GridControl
 
     Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
 
-    Friend WithEvents GetCloseButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SortAscButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetHelpButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SortDescButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetGridMenu As ContextMenuStrip
+    Friend WithEvents GridMenu As ContextMenuStrip
 
-    Friend WithEvents GetEditMenuItem As ToolStripMenuItem
+    Friend WithEvents EditMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetCloseMenuItem As ToolStripMenuItem
+    Friend WithEvents CloseMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetOpenMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetDeleteMenuItem As ToolStripMenuItem
+    Friend WithEvents DetailMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetCopyMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetFirstSeparator As ToolStripSeparator
+    Friend WithEvents FirstSeparator As ToolStripSeparator
 
-    Friend WithEvents GetEditItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents UnsortButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetSecondSeparator As ToolStripSeparator
+    Friend WithEvents SecondSeparator As ToolStripSeparator
 
-    Friend WithEvents GetGroupByMenuItem As ToolStripMenuItem
+    Friend WithEvents GroupByMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetAddItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FilterButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetUndoMenuItem As ToolStripMenuItem
+    Friend WithEvents UndoMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetThirdSeparator As ToolStripSeparator
+    Friend WithEvents ThirdSeparator As ToolStripSeparator
 
-    Friend WithEvents GetSortMenuItem As ToolStripMenuItem
+    Friend WithEvents SortMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetFilterMenuItem As ToolStripMenuItem
+    Friend WithEvents QuickFilterMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetSummaryMenuItem As ToolStripMenuItem
+    Friend WithEvents FilterMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetGroupMenuItem As ToolStripMenuItem
+    Friend WithEvents SummaryMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetColumnsMenuItem As ToolStripMenuItem
+    Friend WithEvents GroupMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetSelectAllMenuItem As ToolStripMenuItem
+    Friend WithEvents ColumnsMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetResetMenuItem As ToolStripMenuItem
+    Friend WithEvents SelectAllMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetShowMenuItem As ToolStripMenuItem
+    Friend WithEvents ResetMenuItem As ToolStripMenuItem
 
-    Friend WithEvents GetFooterMenuItem As ToolStripMenuItem
+    Friend WithEvents ShowMenuItem As ToolStripMenuItem
 
     Friend WithEvents _itemCheckFourth As DevExpress.XtraBars.BarCheckItem
 
-    Friend WithEvents GetDeleteItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CloseButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetMenuSubItem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents MenuSubItem As DevExpress.XtraBars.BarSubItem
 
-    Friend WithEvents GetRefreshItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents HelpButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetPrintItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PreviewButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetRefreshButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RefreshItem As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetPasteButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PrintItem As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetExportButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
 
-    Friend WithEvents GetAddButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetSortDescButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetHintStatic As DevExpress.XtraBars.BarStaticItem
-    Friend WithEvents GetDetailMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetViewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetQuickFilterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteButton As DevExpress.XtraBars.BarButtonItem
 End Class

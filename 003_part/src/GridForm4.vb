@@ -7,13 +7,13 @@ Partial Public NotInheritable Class GridForm4
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents GetEditButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetNewButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetSortButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetExportItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetSaveButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetContextMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetSortAscButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EditItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SortButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExportItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _itemButtonNineteenth As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FooterMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _itemButtonTwentieth As DevExpress.XtraBars.BarButtonItem
 
     Private _lookUpEditor As DevExpress.XtraEditors.LookUpEdit
     ''' <summary>
@@ -78,8 +78,8 @@ Partial Public NotInheritable Class GridForm4
         _defaultValue = defaultValue
         ' Set both ways so the argument always overrides whatever visibility the designer gave the
         ' filter toggle; Never hides it from the toolbar and menus alike.
-        If showFilter Then GetFilterCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else GetFilterCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        If showGroup Then GetGroupCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else GetGroupCheckItem().Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        If showFilter Then FilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else FilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        If showGroup Then GroupCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else GroupCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
     End Sub
 
     'Form overrides dispose to clean up the component list.

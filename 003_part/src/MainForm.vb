@@ -7,8 +7,6 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private _components As System.ComponentModel.IContainer
-
     Friend WithEvents OptionCheckSix As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents GetGroupLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents GetDetailsLabel As DevExpress.XtraEditors.LabelControl
@@ -19,7 +17,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents FirstTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents FourthButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents StatusTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents OptionsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents EleventhLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SeventhTextBox As DevExpress.XtraEditors.TextEdit
@@ -91,6 +89,18 @@ Partial Public NotInheritable Class MainForm
     Private _itemCount As Integer
     Private _amount As Decimal
     Private _suffixText As String
+    Private _components As System.ComponentModel.IContainer
+    Private _autoRun As Boolean
+
+    ''' <summary>
+    ''' selectedIds is the comma-separated list of record ids the callers pass. With autoRun the
+    ''' form closes by itself once a single record has been paid.
+    ''' </summary>
+    Public Sub New(ByVal selectedIds As String, ByVal autoRun As Boolean)
+        InitializeComponent()
+        _selectedIds = selectedIds
+        _autoRun = autoRun
+    End Sub
 
     Private Sub HandleClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ServiceRegistry.SetSlot112(Nothing)

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class MainForm3
     Friend WithEvents SecondLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ThirdCheckBox As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents GetThirdTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ThirdTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FirstButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SecondButton As DevExpress.XtraEditors.SimpleButton
@@ -25,10 +25,10 @@ Partial Public NotInheritable Class MainForm3
     Friend WithEvents NinthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents TenthButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ValueTextBox As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetStatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents FirstLink As DevExpress.XtraEditors.HyperLinkEdit
     Friend WithEvents SecondLink As DevExpress.XtraEditors.HyperLinkEdit
-    Friend WithEvents GetValueTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TitleTextBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents FourthCheckBox As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents FifthCheckBox As DevExpress.XtraEditors.CheckEdit
 
@@ -82,14 +82,14 @@ Partial Public NotInheritable Class MainForm3
                 Else
                     FormLauncher.IsEnabled = False
                 End If
-                RefreshFormState()
+                UpdateAdvancedVisibility()
             Else
                 LabelControl15.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144165971))
                 _flag2 = True
                 If _flag3 = True Then
                     LoadPageData()
                 End If
-                RefreshFormState()
+                UpdateAdvancedVisibility()
             End If
             ' Only DefaultTitle 2 swaps the link texts and the three images; other values keep the
             ' designer defaults.

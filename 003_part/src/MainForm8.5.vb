@@ -30,93 +30,93 @@ Partial Public NotInheritable Class MainForm8
             ' Each lookup's query text is built into its Tag, then read back by the bind call on
             ' the next line. The Tag must always be set before binding. The translated pieces are
             ' joined between fixed pieces, so their order matters.
-            GetCustomerLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354937)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354950)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354977)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetCustomerLookUp(), CStr(GetCustomerLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetRegionLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360587)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360620)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144858643)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetRegionLookUp(), CStr(GetRegionLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetCategoryLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143355106)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354663)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354746)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetCategoryLookUp(), CStr(GetCategoryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetProductLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354801)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354844)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354857)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetProductLookUp(), CStr(GetProductLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            CustomerLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354937)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354950)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354977)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(CustomerLookUp, CStr(CustomerLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            RegionLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360587)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143360620)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144858643)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(RegionLookUp, CStr(RegionLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            CategoryLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143355106)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354663)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354746)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(CategoryLookUp, CStr(CategoryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            ProductLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354801)) & CallerVerifier.GetString2(-1144859291) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354844)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354857)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(ProductLookUp, CStr(ProductLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            GetStateLookUp().Tag = CallerVerifier.GetString2(-1143367437) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
-            GridHelper.BindLookUpFromFile(GetStateLookUp(), CStr(GetStateLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
-            GetCountryLookUp().Tag = CallerVerifier.GetString2(-1143367558) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
-            GridHelper.BindLookUpFromFile(GetCountryLookUp(), CStr(GetCountryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
+            StateLookUp.Tag = CallerVerifier.GetString2(-1143367437) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
+            GridHelper.BindLookUpFromFile(StateLookUp, CStr(StateLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
+            CountryLookUp.Tag = CallerVerifier.GetString2(-1143367558) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144883626)
+            GridHelper.BindLookUpFromFile(CountryLookUp, CStr(CountryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), String.Empty, False, 12)
 
-            GetStatusLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199940)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232838)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367247)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetStatusLookUp(), CStr(GetStatusLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            StatusLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199940)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143199556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1144232838)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367247)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(StatusLookUp, CStr(StatusLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetSortLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetSortLookUp(), CStr(GetSortLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            SortLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(SortLookUp, CStr(SortLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
             ' Built from exactly the same pieces as the sort list, so both lookups show the same
             ' rows.
-            GetLanguageLookUp().Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLanguageLookUp(), CStr(GetLanguageLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
-            GetChannelLookUp().Tag = CallerVerifier.GetString2(-1143354309) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144399821), String.Empty, False) & CallerVerifier.GetString2(-1143353982)
-            GridHelper.BindLookUpFromFile(GetChannelLookUp(), CStr(GetChannelLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
-            GetTimeZoneLookUp().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367266)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367309)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367340)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetTimeZoneLookUp(), CStr(GetTimeZoneLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            LanguageLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354158)) & CallerVerifier.GetString2(-1143123319) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354217)) & CallerVerifier.GetString2(-1144858885) & TranslationModule.Translate(CallerVerifier.GetString2(-1144922556)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143354244)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LanguageLookUp, CStr(LanguageLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            ChannelLookUp.Tag = CallerVerifier.GetString2(-1143354309) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144399821), String.Empty, False) & CallerVerifier.GetString2(-1143353982)
+            GridHelper.BindLookUpFromFile(ChannelLookUp, CStr(ChannelLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144853244), String.Empty, False, 12)
+            TimeZoneLookUp.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367266)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367309)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367340)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(TimeZoneLookUp, CStr(TimeZoneLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetProductSearch().Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(GetProductSearch(), GetProductSearch().Properties.View, CStr(GetProductSearch().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            ProductSearch.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(ProductSearch, ProductSearch.Properties.View, CStr(ProductSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
 
             ' Printer names are fetched once and the same list is shared by all eight printer
             ' combos.
             Dim exprAdaugate As List(Of String) = AppHelper.GetPrinterNamesWithExtras(True, True)
-            GridHelper.FillComboBoxItems(GetComboBoxEdit05(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo2(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo3(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo4(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo5(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo6(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo7(), exprAdaugate, True, 12, False)
-            GridHelper.FillComboBoxItems(GetPrinterCombo8(), exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(ComboBoxEdit05, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo2, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo3, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo4, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo5, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo6, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo7, exprAdaugate, True, 12, False)
+            GridHelper.FillComboBoxItems(PrinterCombo8, exprAdaugate, True, 12, False)
 
-            GetLookUpEdit33().Tag = CallerVerifier.GetString2(-1143367419)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit33(), CStr(GetLookUpEdit33().Tag), CallerVerifier.GetString2(-1144427983), CallerVerifier.GetString2(-1144861573), String.Empty, False, 12)
+            LookUpEdit33.Tag = CallerVerifier.GetString2(-1143367419)
+            GridHelper.BindLookUpFromFile(LookUpEdit33, CStr(LookUpEdit33.Tag), CallerVerifier.GetString2(-1144427983), CallerVerifier.GetString2(-1144861573), String.Empty, False, 12)
 
-            GetLookUpEdit41().Tag = CallerVerifier.GetString2(-1143367034) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), String.Empty, False) & CallerVerifier.GetString2(-1144254220)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit41(), CStr(GetLookUpEdit41().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, False, 12)
+            LookUpEdit41.Tag = CallerVerifier.GetString2(-1143367034) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144025244), String.Empty, False) & CallerVerifier.GetString2(-1144254220)
+            GridHelper.BindLookUpFromFile(LookUpEdit41, CStr(LookUpEdit41.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144246832), String.Empty, False, 12)
             ' Uses the export folder name at the time of this call. If that changes later, the
             ' list is not rebound.
-            GetLookUpEdit48().Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit48(), CStr(GetLookUpEdit48().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            LookUpEdit48.Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(LookUpEdit48, CStr(LookUpEdit48.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
-            GetLookUpEdit55().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366833)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit55(), CStr(GetLookUpEdit55().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
+            LookUpEdit55.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366833)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookUpEdit55, CStr(LookUpEdit55.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
             ' Same pieces as LookUpEdit55 minus its last joined segment. Both bind with the same
             ' trailing argument.
-            GetLookUpEdit54().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit54(), CStr(GetLookUpEdit54().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
-            GetAmountLookUp().Tag = CallerVerifier.GetString2(-1143398665) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143398406), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1143398449)
-            GridHelper.BindLookUpFromFile(GetAmountLookUp(), CStr(GetAmountLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143398514), CallerVerifier.GetString2(-1143398555), False, 12)
+            LookUpEdit54.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143367149)) & CallerVerifier.GetString2(-1143366676) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366783)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366802)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookUpEdit54, CStr(LookUpEdit54.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144331808), String.Empty, False, 12)
+            AmountLookUp.Tag = CallerVerifier.GetString2(-1143398665) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143398406), CallerVerifier.GetString2(-1144900812), False) & CallerVerifier.GetString2(-1143398449)
+            GridHelper.BindLookUpFromFile(AmountLookUp, CStr(AmountLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1143398514), CallerVerifier.GetString2(-1143398555), False, 12)
             ' Same query text and bind arguments as LookUpEdit48.
-            GetLookUpEdit59().Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit59(), CStr(GetLookUpEdit59().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            LookUpEdit59.Tag = CallerVerifier.GetString2(-1143416348) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(LookUpEdit59, CStr(LookUpEdit59.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
 
-            GetLookUpEdit65().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353310)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366854)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366409)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366526)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366621)) & CallerVerifier.GetString2(-1144288047) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366206)) & CallerVerifier.GetString2(-1144288146) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366301)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit65(), CStr(GetLookUpEdit65().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            LookUpEdit65.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1143353310)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366854)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366409)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366526)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366621)) & CallerVerifier.GetString2(-1144288047) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366206)) & CallerVerifier.GetString2(-1144288146) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366301)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LookUpEdit65, CStr(LookUpEdit65.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            GetEndLookUp().Tag = CallerVerifier.GetString2(-1143352597) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144391120), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(GetEndLookUp(), CStr(GetEndLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352750), False, 12)
-            GetSecondEndLookUp().Tag = CallerVerifier.GetString2(-1143352783) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
-            GridHelper.BindLookUpFromFile(GetSecondEndLookUp(), CStr(GetSecondEndLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
-            GetLinkedLookUp().Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902446)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902473)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902624)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366384)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLinkedLookUp(), CStr(GetLinkedLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            EndLookUp.Tag = CallerVerifier.GetString2(-1143352597) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144391120), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(EndLookUp, CStr(EndLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352750), False, 12)
+            SecondEndLookUp.Tag = CallerVerifier.GetString2(-1143352783) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144405635), CallerVerifier.GetString2(-1144244396), False) & CallerVerifier.GetString2(-1144254474)
+            GridHelper.BindLookUpFromFile(SecondEndLookUp, CStr(SecondEndLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099841), CallerVerifier.GetString2(-1143352454), False, 12)
+            LinkedLookUp.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902446)) & CallerVerifier.GetString2(-1144310283) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902473)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1144902624)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1143366384)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(LinkedLookUp, CStr(LinkedLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
 
-            GetPurchaseLookUp().Tag = CallerVerifier.GetString2(-1144900569)
-            GridHelper.BindLookUpFromFile(GetPurchaseLookUp(), CStr(GetPurchaseLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144023773), String.Empty, False, 12)
+            PurchaseLookUp.Tag = CallerVerifier.GetString2(-1144900569)
+            GridHelper.BindLookUpFromFile(PurchaseLookUp, CStr(PurchaseLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144023773), String.Empty, False, 12)
 
-            GetSummaryLookUp().Tag = CallerVerifier.GetString2(-1143365955)
-            GridHelper.BindLookUpFromFile(GetSummaryLookUp(), CStr(GetSummaryLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
-            GetDateLookup().Tag = CallerVerifier.GetString2(-1144900295) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1143365661)
-            GridHelper.BindLookUpFromFile(GetDateLookup(), CStr(GetDateLookup().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
+            SummaryLookUp.Tag = CallerVerifier.GetString2(-1143365955)
+            GridHelper.BindLookUpFromFile(SummaryLookUp, CStr(SummaryLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144074188), String.Empty, False, 12)
+            dateLookup.Tag = CallerVerifier.GetString2(-1144900295) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144421866), String.Empty, False) & CallerVerifier.GetString2(-1143365661)
+            GridHelper.BindLookUpFromFile(dateLookup, CStr(dateLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144899845), String.Empty, False, 12)
 
             ' Items are appended, not replaced. Calling this method twice would list each unit
             ' twice.
-            GetUnitCombo().Properties.Items.Add(CallerVerifier.GetString2(-1144103728))
-            GetUnitCombo().Properties.Items.Add(CallerVerifier.GetString2(-1144104243))
+            UnitCombo.Properties.Items.Add(CallerVerifier.GetString2(-1144103728))
+            UnitCombo.Properties.Items.Add(CallerVerifier.GetString2(-1144104243))
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460569) & ex.Message.ToString, 10000)
@@ -130,134 +130,134 @@ Partial Public NotInheritable Class MainForm8
         ' A single Try covers the whole reset. An exception part way leaves the later controls
         ' with their old values.
         Try
-            GetSearchTextBox().EditValue = String.Empty
+            SearchTextBox.EditValue = String.Empty
 
             ' Kept at 0 rather than DBNull because LoadView's Finally reads these with CInt.
             ' Customer and region must stay numeric.
-            GetCustomerLookUp().EditValue = 0
-            GetRegionLookUp().EditValue = 0
-            GetCategoryLookUp().EditValue = 0
-            GetProductLookUp().EditValue = 0
+            CustomerLookUp.EditValue = 0
+            RegionLookUp.EditValue = 0
+            CategoryLookUp.EditValue = 0
+            ProductLookUp.EditValue = 0
 
             ' DBNull leaves these lookups with no row chosen, unlike the 0 used for the numeric
             ' lookups above.
-            GetStateLookUp().EditValue = DBNull.Value
-            GetCountryLookUp().EditValue = DBNull.Value
+            StateLookUp.EditValue = DBNull.Value
+            CountryLookUp.EditValue = DBNull.Value
 
-            GetEmailTextBox().EditValue = 0
+            EmailTextBox.EditValue = 0
 
-            GetActiveCheck1().EditValue = True
-            GetActiveCheck2().EditValue = False
+            ActiveCheck1.EditValue = True
+            ActiveCheck2.EditValue = False
 
             ' Status defaults to the row keyed 1, not 0 as the other lookups do.
-            GetStatusLookUp().EditValue = 1
+            StatusLookUp.EditValue = 1
 
-            GetSortLookUp().EditValue = 0
-            GetLanguageLookUp().EditValue = 0
+            SortLookUp.EditValue = 0
+            LanguageLookUp.EditValue = 0
 
-            GetProductSearch().EditValue = DBNull.Value
+            ProductSearch.EditValue = DBNull.Value
 
-            GetChannelLookUp().EditValue = DBNull.Value
-            GetLookUpEdit59().EditValue = DBNull.Value
-            GetTimeZoneLookUp().EditValue = 0
+            ChannelLookUp.EditValue = DBNull.Value
+            LookUpEdit59.EditValue = DBNull.Value
+            TimeZoneLookUp.EditValue = 0
 
-            GetMemoEdit51().Text = String.Empty
+            MemoEdit51.Text = String.Empty
 
-            GetAmountLookUp().EditValue = DBNull.Value
+            AmountLookUp.EditValue = DBNull.Value
 
-            GetCheckEdit03().Checked = False
-            GetConfirmCheck().Checked = False
-            GetOptionCheck01().Checked = False
+            CheckEdit03.Checked = False
+            ConfirmCheck.Checked = False
+            OptionCheck01.Checked = False
 
-            GetTextEdit01().Text = String.Empty
+            TextEdit01.Text = String.Empty
 
-            GetCheckEdit11().Checked = False
-            GetComboBoxEdit05().EditValue = String.Empty
-            GetTextEdit07().EditValue = String.Empty
+            checkEdit11.Checked = False
+            ComboBoxEdit05.EditValue = String.Empty
+            TextEdit07.EditValue = String.Empty
 
-            GetCheckEdit10().Checked = False
-            GetSpinEdit26().EditValue = 1
-            GetTextEdit25().EditValue = String.Empty
-            GetFieldText01().EditValue = String.Empty
-            GetTextEdit21().EditValue = String.Empty
-            GetFieldText02().EditValue = String.Empty
-            GetTextEdit17().EditValue = String.Empty
-            GetTextEdit15().EditValue = String.Empty
-            GetTextEdit13().EditValue = String.Empty
-            GetPrinterCombo2().EditValue = String.Empty
-            GetPrinterCombo3().EditValue = String.Empty
-            GetPrinterCombo4().EditValue = String.Empty
-            GetPrinterCombo5().EditValue = String.Empty
-            GetPrinterCombo6().EditValue = String.Empty
-            GetPrinterCombo7().EditValue = String.Empty
-            GetPrinterCombo8().EditValue = String.Empty
-            GetFieldText03().EditValue = String.Empty
-            GetTextEdit74().EditValue = String.Empty
-            GetTextEdit73().EditValue = String.Empty
-            GetFieldText04().EditValue = String.Empty
-            GetTextEdit71().EditValue = String.Empty
-            GetTextEdit70().EditValue = String.Empty
-            GetTextEdit69().EditValue = String.Empty
+            checkEdit10.Checked = False
+            SpinEdit26.EditValue = 1
+            textEdit25.EditValue = String.Empty
+            FieldText01.EditValue = String.Empty
+            textEdit21.EditValue = String.Empty
+            FieldText02.EditValue = String.Empty
+            textEdit17.EditValue = String.Empty
+            textEdit15.EditValue = String.Empty
+            textEdit13.EditValue = String.Empty
+            PrinterCombo2.EditValue = String.Empty
+            PrinterCombo3.EditValue = String.Empty
+            PrinterCombo4.EditValue = String.Empty
+            PrinterCombo5.EditValue = String.Empty
+            PrinterCombo6.EditValue = String.Empty
+            PrinterCombo7.EditValue = String.Empty
+            PrinterCombo8.EditValue = String.Empty
+            FieldText03.EditValue = String.Empty
+            TextEdit74.EditValue = String.Empty
+            TextEdit73.EditValue = String.Empty
+            FieldText04.EditValue = String.Empty
+            TextEdit71.EditValue = String.Empty
+            TextEdit70.EditValue = String.Empty
+            TextEdit69.EditValue = String.Empty
 
-            GetLookUpEdit33().EditValue = 0
+            LookUpEdit33.EditValue = 0
 
-            GetTextEdit37().Text = String.Empty
-            GetTextEdit31().Text = String.Empty
+            textEdit37.Text = String.Empty
+            textEdit31.Text = String.Empty
 
-            GetCheckEdit35().Checked = False
-            GetCheckEdit34().Checked = False
+            checkEdit35.Checked = False
+            CheckEdit34.Checked = False
 
-            GetLookUpEdit55().EditValue = 0
-            GetLookUpEdit54().EditValue = 0
+            LookUpEdit55.EditValue = 0
+            LookUpEdit54.EditValue = 0
             ' Defaults to 30, not empty, so the field always starts with a number.
-            GetTextEdit46().EditValue = 30
+            TextEdit46.EditValue = 30
 
-            GetLookUpEdit48().EditValue = DBNull.Value
-            GetLookUpEdit41().EditValue = DBNull.Value
+            LookUpEdit48.EditValue = DBNull.Value
+            LookUpEdit41.EditValue = DBNull.Value
 
-            GetOptionCheck02().Checked = False
-            GetOptionCheck03().Checked = False
+            OptionCheck02.Checked = False
+            OptionCheck03.Checked = False
 
-            GetOptionCheck04().Checked = False
-            GetOptionCheck05().Checked = False
-            GetOptionCheck06().Checked = False
-            GetOptionCheck07().Checked = False
-            GetOptionCheck08().Checked = False
+            OptionCheck04.Checked = False
+            OptionCheck05.Checked = False
+            OptionCheck06.Checked = False
+            OptionCheck07.Checked = False
+            OptionCheck08.Checked = False
 
-            GetFieldText05().EditValue = String.Empty
-            GetFieldText06().EditValue = String.Empty
-            GetFieldText07().EditValue = String.Empty
-            GetFieldText08().EditValue = String.Empty
-            GetFieldText09().EditValue = String.Empty
-            GetFieldText10().EditValue = String.Empty
-            GetFieldText11().EditValue = String.Empty
+            FieldText05.EditValue = String.Empty
+            FieldText06.EditValue = String.Empty
+            FieldText07.EditValue = String.Empty
+            FieldText08.EditValue = String.Empty
+            FieldText09.EditValue = String.Empty
+            FieldText10.EditValue = String.Empty
+            FieldText11.EditValue = String.Empty
 
-            GetOptionCheck09().Checked = False
-            GetCheckEdit61().Checked = False
-            GetLookUpEdit65().EditValue = 0
-            GetFieldText12().Text = String.Empty
+            OptionCheck09.Checked = False
+            CheckEdit61.Checked = False
+            LookUpEdit65.EditValue = 0
+            FieldText12.Text = String.Empty
 
-            GetOptionCheck10().Checked = False
-            GetOptionCheck11().Checked = False
-            GetOptionCheck12().Checked = False
-            GetSecondCheck().Checked = False
+            OptionCheck10.Checked = False
+            OptionCheck11.Checked = False
+            OptionCheck12.Checked = False
+            SecondCheck.Checked = False
 
-            GetOptionCheck13().Checked = False
+            OptionCheck13.Checked = False
 
             ' GetChangedCheck is not reset in this method. The enabled state follows whatever that
             ' box already holds.
-            SetOptionControlsEnabled(GetChangedCheck().Checked)
+            SetOptionControlsEnabled(ChangedCheck.Checked)
 
-            GetEndLookUp().EditValue = DBNull.Value
-            GetSecondEndLookUp().EditValue = DBNull.Value
+            EndLookUp.EditValue = DBNull.Value
+            SecondEndLookUp.EditValue = DBNull.Value
 
-            GetOptionCheck13().Checked = False
-            GetThirdCheck().Checked = False
+            OptionCheck13.Checked = False
+            ThirdCheck.Checked = False
 
-            GetNameText().EditValue = String.Empty
+            nameText.EditValue = String.Empty
 
             ' Auto starts on, unlike the other check boxes here, which start off.
-            GetAutoCheck().Checked = True
+            autoCheck.Checked = True
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460322) & ex.Message.ToString, 10000)
@@ -298,13 +298,13 @@ Partial Public NotInheritable Class MainForm8
                 ' together if the id is moved or renamed.
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143365685) & _viewId.ToString & CallerVerifier.GetString2(-1144253922)
 
-                GetApplyButton().Caption = CallerVerifier.GetString2(-1143365821) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString & CallerVerifier.GetString2(-1144100262)
+                ApplyButton.Caption = CallerVerifier.GetString2(-1143365821) & DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName).ToString & CallerVerifier.GetString2(-1144100262)
 
                 ' Reads the search box after it has been filled, so the title shows the loaded
                 ' view's name rather than the previous one.
-                Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143365862)) & GetSearchTextBox().Text
+                Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143365862)) & SearchTextBox.Text
 
-                SetOptionControlsEnabled(GetChangedCheck().Checked)
+                SetOptionControlsEnabled(ChangedCheck.Checked)
 
                 ' Called directly with no sender or event args, so the handler must not rely on
                 ' either.
@@ -321,8 +321,8 @@ Partial Public NotInheritable Class MainForm8
             ' CInt accepts Nothing as 0 but throws on DBNull. ResetControlValues sets these two
             ' lookups to 0 for that reason. This block runs outside the inner Catch, so an
             ' exception here reaches the caller instead of the alert.
-            _regionId = CInt(GetRegionLookUp().EditValue)
-            _customerId = CInt(GetCustomerLookUp().EditValue)
+            _regionId = CInt(RegionLookUp.EditValue)
+            _customerId = CInt(CustomerLookUp.EditValue)
 
             RefreshActionVisibility()
         End Try

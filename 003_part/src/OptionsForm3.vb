@@ -155,14 +155,14 @@ Partial Public NotInheritable Class OptionsForm3
             ' Colours are stored by name. An unknown name does not throw; it gives a colour whose
             ' ARGB value is zero.
             AccentColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142271953)).Value)
-            SecondaryColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142271948)).Value)
+            TextColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142271948)).Value)
             BackColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142271983)).Value)
             ShowGridCheck.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1142271931)).Value)
 
             ThemeSpin.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272140)).Value)
             ShadowColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272222)).Value)
             BorderColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272246)).Value)
-            SeparatorColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272238)).Value)
+            HighlightColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272238)).Value)
             ThemeCheck.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272163)).Value)
 
             PreviewSpin.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142271751)).Value)
@@ -174,12 +174,12 @@ Partial Public NotInheritable Class OptionsForm3
             RetrySpin.EditValue = Integer.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272010)).Value)
             WarningColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272090)).Value)
             ErrorColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272125)).Value)
-            HighlightColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272152)).Value)
+            InfoColor.Color = Color.FromName(mmxml.Element(CallerVerifier.GetString2(-1142272152)).Value)
             VerboseCheck.Checked = Boolean.Parse(mmxml.Element(CallerVerifier.GetString2(-1142272036)).Value)
 
             PortText.Text = mmxml.Element(CallerVerifier.GetString2(-1143055885)).Value
             ServerText.Text = mmxml.Element(CallerVerifier.GetString2(-1142271567)).Value
-            FooterText.Text = mmxml.Element(CallerVerifier.GetString2(-1142271576)).Value
+            PasswordText.Text = mmxml.Element(CallerVerifier.GetString2(-1142271576)).Value
             UserNameText.Text = mmxml.Element(CallerVerifier.GetString2(-1142271548)).Value
 
             ' A failure on the print theme only raises a timed alert, so the fields below are

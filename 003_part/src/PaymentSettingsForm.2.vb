@@ -4,35 +4,24 @@ Imports Newtonsoft.Json
 Partial Public NotInheritable Class PaymentSettingsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GetTextEdit5 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit6 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetTextEdit7 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLabelControl7 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSimpleButton4 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTextEdit8 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSimpleButton7 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetGroupControl2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetTextEdit9 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetTextEdit10 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl9 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLabelControl10 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSimpleButton6 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetLabelControl11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit11 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetGroupControl3 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetSimpleButton5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetSimpleButton8 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetLabelControl12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit12 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl13 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetSimpleButton9 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTextEdit14 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnVivaAuthenticate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnSelectVivaClientId As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CustomerNexi As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnNexiAuth As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents UPasswordNexi As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents BtnOpenSectionSix As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnClearNexiCredentials As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl29 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BtnResetNexiDefaults As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
 
     Private Sub PaymentSettingsForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
@@ -44,7 +33,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
                 Exit Sub
             End If
 
-            _reportSource = DataAccess2.GetTableSchema(_deviceKey)
+            _reportSource = DataAccess2.GetTableSchema(_configValue)
             ' Without key columns there is nothing to build the key filter from, so loading stops
             ' here and the form closes.
             If Me._reportSource.KeyColumns Is Nothing Then
@@ -55,26 +44,26 @@ Partial Public NotInheritable Class PaymentSettingsForm
             _pendingKey = CallerVerifier.GetString2(-1144101327)
             ' The version items are added before LoadSettings sets cboVersion.Text.
             FillVersionItems()
-            _formControls = GridHelper.CollectFormControls(Me, _reportSource)
+            _controls = GridHelper.CollectFormControls(Me, _reportSource)
             ' A device-specific value is tried first. If the scalar lookup on it returns 0, a
             ' fixed value is used instead.
-            DataAccess.BaseUrl = "MPL|" & _deviceKey
+            DataAccess.BaseUrl = "MPL|" & _configValue
             If DataAccess2.ExecuteScalarInt(DataAccess.BaseUrl) = 0 Then
                 DataAccess.BaseUrl = CallerVerifier.GetString2(-1144326012)
             End If
 
-            _loadMode = 1
-            _keyFilter = SqlClauseBuilder.BuildArrayValueList(_deviceKey, _reportSource.KeyColumns, True)
+            _recordId = 1
+            _currentCode = SqlClauseBuilder.BuildArrayValueList(_configValue, _reportSource.KeyColumns, True)
             ' This holds one blank string per collected control, so the values line up index by
-            ' index with _formControls.
-            _controlValues = DataAccess.CreateBlankStrings(_formControls.Count)
-            DataAccess2.FillControlsFromReader(_controlValues, _keyFilter, _pendingKey, _loadMode, String.Empty, 10, Nothing)
+            ' index with _controls.
+            _names = DataAccess.CreateBlankStrings(_controls.Count)
+            DataAccess2.FillControlsFromReader(_names, _currentCode, _pendingKey, _recordId, String.Empty, 10, Nothing)
             ' _isLoading is True only while stored values and parsed settings are written into the
             ' controls.
             _isLoading = True
             ' LoadSettings parses txtSettings.Text, so the stored control values must be written
             ' into the form before it runs.
-            GridHelper.FillControlValues(0, Me, _formControls, _controlValues)
+            GridHelper.FillControlValues(0, Me, _controls, _names)
             LoadSettings()
             _isLoading = False
 
@@ -83,7 +72,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Security"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' This runs on every path, including after Close and Exit Sub in the checks above.
-            TranslationModule.TranslateForm(Me, Me.BarManager1, Nothing)
+            TranslationModule.TranslateForm(Me, Me.BarManager, Nothing)
         End Try
     End Sub
 
@@ -93,8 +82,8 @@ Partial Public NotInheritable Class PaymentSettingsForm
     ''' </summary>
     Private Sub FillVersionItems()
         Try
-            GetComboBoxEdit1.Properties.Items.Add("Nexi (N)")
-            GetComboBoxEdit1.Properties.Items.Add("Nexi (NS)")
+            ComboBoxEdit1.Properties.Items.Add("Nexi (N)")
+            ComboBoxEdit1.Properties.Items.Add("Nexi (NS)")
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Combobox Description Error! " & ex.Message.ToString(), 10000)
         End Try
@@ -126,54 +115,54 @@ Partial Public NotInheritable Class PaymentSettingsForm
         Try
             ' If the text does not parse, the next line throws and the catch below shows an alert.
             ' Fields filled before the failure keep their new values.
-            Dim settings = JsonConvert.DeserializeObject(Of PaymentGateway2.PosConfig)(Me.txtSettings.Text, ApiClient.JsonSettings)
+            Dim settings = JsonConvert.DeserializeObject(Of PaymentGateway2.PosConfig)(Me.MemoEdit1.Text, ApiClient.JsonSettings)
             ' Settings is published before any field is filled, so it holds the parsed
             ' configuration even when a later assignment throws.
             PaymentGateway2.Settings = settings
-            Me.TxtAspId.Text = settings.ASP_UUID
-            Me.TxtAspToken.Text = settings.ASP_APIToken
-            Me.TxtAspEndpoint.Text = settings.ASP_EndPoint
-            Me.TxtCarrier.Text = settings.ASP_Carriers
+            Me.TextEdit4.Text = settings.ASP_UUID
+            Me.TextEdit3.Text = settings.ASP_APIToken
+            Me.TextEdit2.Text = settings.ASP_EndPoint
+            Me.TextEdit1.Text = settings.ASP_Carriers
 
             ' Mellon's version is written to the same combo whose items are the Nexi entries.
             If Not settings.Mellon Is Nothing Then
                 '' Mellon
-                Me.txtAnteipairos.Text = settings.Mellon.POS_Endpoint
-                Me.GetComboBoxEdit1.Text = settings.Mellon.Version
+                Me.TextEdit11.Text = settings.Mellon.POS_Endpoint
+                Me.ComboBoxEdit1.Text = settings.Mellon.Version
 
-                Me.UsernameCustomerEpay.Text = settings.Mellon.POS_UsernameCustomer
-                Me.PasswordCustomerEpay.Text = settings.Mellon.POS_PasswordCustomer
-                Me.TimeOutMellon.Value = settings.Mellon.POS_Timeout
-                Me.TokenAccessCustomerEpay.Text = settings.Mellon.POS_TokenAccessCustomer
-                Me.TokenRefreshCustomerEpay.Text = settings.Mellon.POS_TokenRefreshCustomer
-                Me.timeEnd.Text = settings.Mellon.POS_TokenAccessCustomerTime
-                Me.timeEnd1.Text = settings.Mellon.POS_TokenRefreshCustomerTime
+                Me.TextEdit9.Text = settings.Mellon.POS_UsernameCustomer
+                Me.TextEdit10.Text = settings.Mellon.POS_PasswordCustomer
+                Me.SpinEdit1.Value = settings.Mellon.POS_Timeout
+                Me.TextEdit6.Text = settings.Mellon.POS_TokenAccessCustomer
+                Me.TextEdit8.Text = settings.Mellon.POS_TokenRefreshCustomer
+                Me.TextEdit5.Text = settings.Mellon.POS_TokenAccessCustomerTime
+                Me.TextEdit7.Text = settings.Mellon.POS_TokenRefreshCustomerTime
 
             End If
 
             '' Nexi
             If Not settings.Nexi Is Nothing Then
-                Me.GetTextEdit14.Text = settings.Nexi.POS_Endpoint
-                Me.GetTextEdit12.Text = settings.Nexi.POS_UsernameCustomer
-                Me.GetTextEdit13.Text = settings.Nexi.POS_PasswordCustomer
-                Me.GetSpinEdit2.Value = settings.Nexi.POS_Timeout
-                Me.GetTextEdit10.Text = settings.Nexi.POS_TokenAccessCustomer
-                Me.GetTextEdit11.Text = settings.Nexi.POS_TokenRefreshCustomer
-                Me.GetTextEdit9.Text = settings.Nexi.POS_TokenAccessCustomerTime
-                Me._ninthTabTextBox3.Text = settings.Nexi.POS_TokenRefreshCustomerTime
+                Me.TextEdit45.Text = settings.Nexi.POS_Endpoint
+                Me.TextEdit43.Text = settings.Nexi.POS_UsernameCustomer
+                Me.TextEdit44.Text = settings.Nexi.POS_PasswordCustomer
+                Me.SpinEdit4.Value = settings.Nexi.POS_Timeout
+                Me.TextEdit26.Text = settings.Nexi.POS_TokenAccessCustomer
+                Me.TextEdit42.Text = settings.Nexi.POS_TokenRefreshCustomer
+                Me.TextEdit40.Text = settings.Nexi.POS_TokenAccessCustomerTime
+                Me.TextEdit41.Text = settings.Nexi.POS_TokenRefreshCustomerTime
 
             End If
 
             '' Epay
             If Not settings.EPay Is Nothing Then
-                Me.txtAnteipairos2.Text = settings.EPay.POS_Endpoint
-                Me.txtusername2.Text = settings.EPay.POS_UsernameCustomer
-                Me.PasswordEpay.Text = settings.EPay.POS_PasswordCustomer
-                Me.TimeOutEpay.Value = settings.EPay.POS_Timeout
-                Me.TokenAccessEpay.Text = settings.EPay.POS_TokenAccessCustomer
-                Me.TokenRefreshEpay.Text = settings.EPay.POS_TokenRefreshCustomer
-                Me.labTime1.Text = settings.EPay.POS_TokenAccessCustomerTime
-                Me.labTime2.Text = settings.EPay.POS_TokenRefreshCustomerTime
+                Me.TextEdit18.Text = settings.EPay.POS_Endpoint
+                Me.TextEdit16.Text = settings.EPay.POS_UsernameCustomer
+                Me.TextEdit34.Text = settings.EPay.POS_PasswordCustomer
+                Me.SpinEdit2.Value = settings.EPay.POS_Timeout
+                Me.TextEdit13.Text = settings.EPay.POS_TokenAccessCustomer
+                Me.TextEdit15.Text = settings.EPay.POS_TokenRefreshCustomer
+                Me.TextEdit12.Text = settings.EPay.POS_TokenAccessCustomerTime
+                Me.TextEdit14.Text = settings.EPay.POS_TokenRefreshCustomerTime
             End If
 
 
@@ -181,13 +170,13 @@ Partial Public NotInheritable Class PaymentSettingsForm
             If Not settings.Viva Is Nothing Then
                 ' Viva has two endpoints, and the second goes to the merchant field. It uses a
                 ' client id and secret with a single access token and no refresh token.
-                Me.GetTextEdit16.Text = settings.Viva.POS_Endpoint
-                Me.GetTextEdit8.Text = settings.Viva.POS_Endpoint2
-                Me.GetTextEdit5.Text = settings.Viva.POS_ClientId
-                Me.GetTextEdit15.Text = settings.Viva.POS_ClientSecret
-                Me.GetSpinEdit1.Value = settings.Viva.POS_Timeout
-                Me.GetTextEdit7.Text = settings.Viva.POS_AccessToken
-                Me.GetTextEdit6.Text = settings.Viva.POS_AccessTokenTime
+                Me.TextEdit39.Text = settings.Viva.POS_Endpoint
+                Me.TextEdit36.Text = settings.Viva.POS_Endpoint2
+                Me.TextEdit37.Text = settings.Viva.POS_ClientId
+                Me.TextEdit38.Text = settings.Viva.POS_ClientSecret
+                Me.SpinEdit3.Value = settings.Viva.POS_Timeout
+                Me.TextEdit20.Text = settings.Viva.POS_AccessToken
+                Me.TextEdit35.Text = settings.Viva.POS_AccessTokenTime
             End If
 
 

@@ -28,54 +28,54 @@ Partial Public NotInheritable Class PaymentSettingsForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents GetSimpleButton10 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetSimpleButton11 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetLabelControl15 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSpinEdit1 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents GetTextEdit18 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLabelControl17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit15 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetSimpleButton15 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTextEdit16 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetGroupControl4 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetTextEdit19 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetTextEdit20 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl20 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLabelControl21 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSimpleButton16 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTextEdit21 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl22 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSimpleButton17 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetSimpleButton12 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetXtraTabPage3 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents GetGroupControl5 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetTextEdit23 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetTextEdit24 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl23 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLabelControl24 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSimpleButton13 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _ninthTabTextBox3 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl25 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit25 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetGroupControl7 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetSimpleButton14 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetSimpleButton18 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetLabelControl19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSpinEdit2 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents GetTextEdit22 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl26 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetLabelControl27 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTextEdit26 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetSimpleButton23 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetTextEdit27 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetLabelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton13 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton14 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEdit3 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents TextEdit37 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _seventhTabLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit38 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton17 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit39 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit35 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit20 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton12 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit40 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton15 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton18 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit41 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit42 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _ninthTabLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _ninthTabLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton16 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit36 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _ninthTabLabel3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton19 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton20 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _tenthTabLabel1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpinEdit4 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents TextEdit43 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl31 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit44 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButton21 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit45 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl32 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' This is the only combo box on the form, and it sits in the tenth group with the same field
     ''' layout as the sixth and seventh groups.
     ''' </summary>
-    Friend WithEvents _tenthTabComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
 
     ''' <summary>
     ''' This is read once per form instance while the instance is built, before any control exists.

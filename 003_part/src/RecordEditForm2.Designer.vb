@@ -24,44 +24,128 @@ Partial NotInheritable Class RecordEditForm2
     Friend WithEvents _barButton8 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _label1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _button1 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents GetFirstTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _text2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label3 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSecondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _lookUp1 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents _label5 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetGroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _group1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label6 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetFifthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text3 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label7 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetNinthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text4 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetRateEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text5 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label9 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetRateEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text6 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _barButton9 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetGroupControl2 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetCodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _group2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _text7 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label11 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetInfoEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text8 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetInfoEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text9 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label13 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetEleventhTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text10 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label14 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetFourthTextBox2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetThirdTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text12 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _label16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetSecondTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _text13 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label17 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _text14 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _label18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetQuaternaryLookUp As DevExpress.XtraEditors.LookUpEdit
-    Friend WithEvents searchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _gridView12 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _lookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents _searchLookUp1 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents FirstLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DateEditor As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents TimeEditor As DevExpress.XtraEditors.TimeEdit
+    Friend WithEvents SeventhTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NotesMemo2 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents SearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents ContinueButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents FirstTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EighthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NinthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TwelfthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TenthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AmountEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondLookUp2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents SecondLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents EleventhTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DetailTextBox1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DetailTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FourthTextBox2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ThirdTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FirstTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SixthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ThirdTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FifthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FourthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EighthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents OperatingCostTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtraFieldEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InvoiceTotalEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SixthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FifthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FourthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents VatTotalEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LookUpEditor As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUpSelector As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DescriptionSearchLookUp As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents NinthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FirstCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RateEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RateEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents InfoEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ValueEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RateEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ThirteenthTextBox As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TenthTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EleventhTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BaseAmountEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtraEntry1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtraEntry2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtraEntry3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtraEntry4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ExtraEntry5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents VatRateTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SurchargeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferenceEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents FirstMenuItem As ToolStripMenuItem
+    Friend WithEvents NinthButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SeventhButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarSubMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents FifthButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents StatusItemThree As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RowIndexStatusItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents ToolbarCheckItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ThirdButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EleventhToolbarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TwelfthToolbarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NinthToolbarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TenthToolbarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ThirdBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FifthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SixthBarButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EighthButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FirstButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SecondButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FourthButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BaseAmountItem As DevExpress.XtraBars.BarEditItem
 End Class

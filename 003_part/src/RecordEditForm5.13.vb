@@ -39,7 +39,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 If sqlReader.HasRows Then
                     '--Bilgiler Dolduruluyor--
                     sqlReader.Read()
-                    CountTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362410))
+                    MainCodeTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362410))
                     ' Only the numeric columns go through ParseRoundedDecimal with 4. The other
                     ' columns are assigned as read, so a DBNull reaches the editor unchanged.
                     CodeTextEdit2.EditValue = AppHelper.ParseRoundedDecimal(sqlReader.Item(CallerVerifier.GetString2(-1144227034)), 4)
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     WeightTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1144204688))
                     NoteTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143363004))
                     CommentMemoEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143363291))
-                    TextEdit49.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362922))
+                    DetailTextEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143362922))
                     DueDateEdit.EditValue = sqlReader.Item(CallerVerifier.GetString2(-1143363301))
                 End If
                 sqlReader.Close()
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 If oleReader.HasRows Then
                     '--Bilgiler Dolduruluyor--
                     oleReader.Read()
-                    CountTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362410))
+                    MainCodeTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362410))
                     CodeTextEdit2.EditValue = AppHelper.ParseRoundedDecimal(oleReader.Item(CallerVerifier.GetString2(-1144227034)), 4)
                     ColorTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362340))
                     UnitPriceTextEdit.EditValue = AppHelper.ParseRoundedDecimal(oleReader.Item(CallerVerifier.GetString2(-1143362857)), 4)
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     WeightTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1144204688))
                     NoteTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143363004))
                     CommentMemoEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143363291))
-                    TextEdit49.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362922))
+                    DetailTextEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143362922))
                     DueDateEdit.EditValue = oleReader.Item(CallerVerifier.GetString2(-1143363301))
                 End If
                 oleReader.Close()
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     If sqlReader.HasRows Then
                         sqlReader.Read()
                         stokGrubu = sqlReader.Item(CallerVerifier.GetString2(-1144858664))
-                        stokAltGrubu = sqlReader.Item(CallerVerifier.GetString2(-1143015324))
+                        CardId = sqlReader.Item(CallerVerifier.GetString2(-1143015324))
                         stokVaryantVar = sqlReader.Item(CallerVerifier.GetString2(-1144901792))
                         stokTuru = sqlReader.Item(CallerVerifier.GetString2(-1143015307))
                         stokVaryantId = sqlReader.Item(CallerVerifier.GetString2(-1143015355))
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         '--Bilgiler Dolduruluyor--
                         oleReader.Read()
                         stokGrubu = oleReader.Item(CallerVerifier.GetString2(-1144858664))
-                        stokAltGrubu = oleReader.Item(CallerVerifier.GetString2(-1143015324))
+                        CardId = oleReader.Item(CallerVerifier.GetString2(-1143015324))
                         stokVaryantVar = oleReader.Item(CallerVerifier.GetString2(-1144901792))
                         stokTuru = oleReader.Item(CallerVerifier.GetString2(-1143015307))
                         stokVaryantId = oleReader.Item(CallerVerifier.GetString2(-1143015355))
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' nothing from the previous category stays active.
                 urunTipi = 0
                 DocumentName = String.Empty
-                stokAltGrubu = 0
+                CardId = 0
                 NinthBarButton2.Enabled = False
                 stokKullaniciVar = False
                 stokSeriVar = False
@@ -406,11 +406,11 @@ Partial Public NotInheritable Class RecordEditForm5
             ' This runs on every exit, including the Exit Sub after a missing row and any
             ' exception. The switch is visible and checked only when Number08 is nonzero.
             If Number08 = 0 Then
-                GetAutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                GetAutoSaveSwitch.Checked = False
+                AutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                AutoSaveSwitch.Checked = False
             Else
-                GetAutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                GetAutoSaveSwitch.Checked = True
+                AutoSaveSwitch.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                AutoSaveSwitch.Checked = True
             End If
             RefreshColumnCaptions()
         End Try

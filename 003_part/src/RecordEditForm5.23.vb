@@ -73,7 +73,7 @@ Partial Public NotInheritable Class RecordEditForm5
             mdata.Add(EmailTextEdit.EditValue)
             mdata.Add(TextEditor01.EditValue)
             mdata.Add(MemoEditor01.EditValue)
-            mdata.Add(TextEdit56.EditValue)
+            mdata.Add(OptionEdit.EditValue)
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(CategoryLookUp, String.Empty, False, False), CategoryLookUp.EditValue, String.Empty))
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(RegionLookUp2, String.Empty, False, False), RegionLookUp2.EditValue, String.Empty))
             mdata.Add(NoteTextEdit.EditValue)
@@ -94,21 +94,21 @@ Partial Public NotInheritable Class RecordEditForm5
             mdata.Add(WidthTextEdit.EditValue)
             mdata.Add(LengthTextEdit.EditValue)
             mdata.Add(DepthTextEdit.EditValue)
-            mdata.Add(TextEdit30.EditValue)
+            mdata.Add(VolumeEdit.EditValue)
             mdata.Add(HeightTextEdit.EditValue)
             mdata.Add(WeightTextEdit.EditValue)
-            mdata.Add(thirdTextEdit.EditValue)
+            mdata.Add(PackageTextEdit.EditValue)
             mdata.Add(CommentMemoEdit.EditValue)
-            mdata.Add(NotesTextEdit.EditValue)
+            mdata.Add(OriginTextEdit.EditValue)
             ' The displayed text is sent, not the date value, so its format follows the editor's
             ' display format.
             mdata.Add(DueDateEdit.Text)
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(BillingLookUp, String.Empty, False, False), BillingLookUp.EditValue, String.Empty))
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(ShippingLookUp, String.Empty, False, False), ShippingLookUp.EditValue, String.Empty))
             mdata.Add(IIf(GridHelper.ValidateLookUpEdit(LookupEditor01, String.Empty, False, False), LookupEditor01.EditValue, String.Empty))
-            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUp1, String.Empty, False, False), GetLookUp1.EditValue, String.Empty))
-            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(GetLookUp2, String.Empty, False, False), GetLookUp2.EditValue, String.Empty))
-            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(GetProfileLookUp, String.Empty, False, False), GetProfileLookUp.EditValue, String.Empty))
+            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(LookUp1, String.Empty, False, False), LookUp1.EditValue, String.Empty))
+            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(LookUp2, String.Empty, False, False), LookUp2.EditValue, String.Empty))
+            mdata.Add(IIf(GridHelper.ValidateLookUpEdit(ProfileLookUp, String.Empty, False, False), ProfileLookUp.EditValue, String.Empty))
 
             Dim i As Integer
             Dim cels As New List(Of String)
@@ -265,8 +265,8 @@ Partial Public NotInheritable Class RecordEditForm5
         ContactTextEdit.Properties.ReadOnly = False
         WidthTextEdit.Properties.ReadOnly = False
         LengthTextEdit.Properties.ReadOnly = False
-        thirdTextEdit.Properties.ReadOnly = False
-        NotesTextEdit.Properties.ReadOnly = False
+        PackageTextEdit.Properties.ReadOnly = False
+        OriginTextEdit.Properties.ReadOnly = False
     End Sub
 
 

@@ -135,26 +135,26 @@ Partial Public NotInheritable Class RecordEditForm5
             If FormLauncher.CityName.Length > 0 Then HistoryTabPage.Text = FormLauncher.CityName Else HistoryTabPage.PageVisible = False
             NoticeLabel.Text = FormLauncher.PostalCode
             ReferenceLabel.Text = FormLauncher.CountryCode
-            StatusLabel01.Text = FormLauncher.CurrencyCode
+            StatusLabel.Text = FormLauncher.CurrencyCode
             If NoticeLabel.Text.Length = 0 Then BillingLookUp.Visible = False
-            If ReferenceLabel.Text.Length = 0 Then LookUp14.Visible = False
-            If StatusLabel01.Text.Length = 0 Then GetProfileLookUp.Visible = False
+            If ReferenceLabel.Text.Length = 0 Then ReferenceLookUp.Visible = False
+            If StatusLabel.Text.Length = 0 Then ProfileLookUp.Visible = False
             ConfirmButton.Visible = FormLauncher.IsExported
             If FormLauncher.CustomerCode.Length = 0 Then
-                NoteLabel.Visible = False
-                GetLookUp1.Visible = False
+                CustomerCodeLabel.Visible = False
+                LookUp1.Visible = False
             Else
-                NoteLabel.Visible = True
-                NoteLabel.Text = FormLauncher.CustomerCode
-                GetLookUp1.Visible = True
+                CustomerCodeLabel.Visible = True
+                CustomerCodeLabel.Text = FormLauncher.CustomerCode
+                LookUp1.Visible = True
             End If
             If FormLauncher.CustomerName.Length = 0 Then
-                Label32.Visible = False
-                GetLookUp2.Visible = False
+                GetLabel4.Visible = False
+                LookUp2.Visible = False
             Else
-                Label32.Visible = True
-                Label32.Text = FormLauncher.CustomerName
-                GetLookUp2.Visible = True
+                GetLabel4.Visible = True
+                GetLabel4.Text = FormLauncher.CustomerName
+                LookUp2.Visible = True
             End If
             RenderPrimaryTags()
             ClearInputs()
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 If Flag17 Then OpenPoleDisplayPort()
             Catch
             End Try
-            If FormLauncher.PageSize > 0 And DataAccess.IsDirty And DataAccess.IsAutoStartEnabled Then PrintItemButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            If FormLauncher.PageSize > 0 And DataAccess.IsDirty And DataAccess.IsAutoStartEnabled Then ExtraBarItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             If FormLauncher.ActiveFilterCount > 0 And DataAccess.IsDirty And Not (Flag30 Or _isReadOnly) Then MainTabPage.PageVisible = True
             LoadPageNumbers()
             If _isNewRecord2 Then
@@ -268,8 +268,8 @@ Partial Public NotInheritable Class RecordEditForm5
             LoadColumns()
             UpdateStatusBadge()
             ApplyControlAccess(MainMenuHelper.IsConfigured)
-            UpdateButtonEnabled(RegionLookUp, GetBrowseButton)
-            UpdateButtonEnabled(StatusLookUp, GetClearButton)
+            UpdateButtonEnabled(RegionLookUp, BrowseButton)
+            UpdateButtonEnabled(StatusLookUp, ClearButton)
             If Not GridHelper.ValidateLookUpEdit(LookUpEditor03, String.Empty, False, False) And Not _isNewRecord2 Then GridHelper.ShowTimedAlert(TranslationModule.Translate("Sua quantidade atual de pedidos não foi salva! Se deseja alterá-la, deve-se salvar o pedido!"), 10000)
         End Try
     End Sub

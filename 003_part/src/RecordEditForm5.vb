@@ -34,30 +34,92 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' control to one unhooks its Handles-clause handlers from the old control and hooks them to
     ''' the new one; assigning Nothing just unhooks them.
     ''' </summary>
+    Friend WithEvents BarManager2 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Toolbar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents ToolbarButton012 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton022 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton032 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton042 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Toolbar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents ToolbarButton052 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton062 As DevExpress.XtraBars.BarButtonItem
     ''' <summary>
     ''' A repository item holds editor settings only. The value shown lives with the bar item or
     ''' grid cell that uses it, not in the repository item.
     ''' </summary>
+    Friend WithEvents RepoCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
     ''' <summary>
     ''' Bars managed by BarManager2 are hosted in these four dock controls, one for each edge of the
     ''' form.
     ''' </summary>
+    Friend WithEvents DockTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents DockBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents DockLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents DockRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents StaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RepoCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents StaticItem2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents StaticItem3 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents StaticItem4 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents ToolbarButton072 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarButton082 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Label01 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton01 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label02 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit02 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label03 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label04 As DevExpress.XtraEditors.LabelControl
     ''' <summary>
     ''' A LookUpEdit's EditValue holds the ValueMember key, not the displayed text. When nothing is
     ''' chosen, EditValue is Nothing or DBNull, so convert it only after checking.
     ''' </summary>
+    Friend WithEvents LookUp01 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Label05 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl01 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label06 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit03 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label07 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit04 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label08 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit05 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label09 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit06 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ToolbarButton092 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupControl02 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TextEdit07 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit08 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit09 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl03 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Label16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit14 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUp02 As DevExpress.XtraEditors.LookUpEdit
     ''' <summary>
     ''' A SearchLookUpEdit shows and searches its dropdown rows in the GridView set as its popup
     ''' view, so dropdown columns are configured on that view.
     ''' </summary>
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents SearchLookUp01 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents GridView01 As DevExpress.XtraGrid.Views.Grid.GridView
     ''' <summary>
     ''' When the date is cleared, EditValue can be Nothing. Read it through a null check before
     ''' converting it to a DateTime.
     ''' </summary>
-    Friend WithEvents GetStartDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents DateEdit01 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView02 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ContextMenu1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuItem013 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem023 As System.Windows.Forms.ToolStripMenuItem
@@ -68,7 +130,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuSeparator022 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem063 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton102 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents MainLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp03 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButton02 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Label21 As DevExpress.XtraEditors.LabelControl
@@ -112,7 +174,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents ToolbarButton21 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton22 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton23 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetLanguageLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp04 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TextEdit23 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButton05 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ToolbarButton24 As DevExpress.XtraBars.BarButtonItem
@@ -123,10 +185,10 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents ToolbarButton27 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarButton28 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents CheckItem012 As DevExpress.XtraBars.BarCheckItem
-    Friend WithEvents GetLoggingCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents GetTrackingCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit01 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit02 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Label28 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetThemeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp05 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TabControl012 As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents TabPage012 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPage022 As DevExpress.XtraTab.XtraTabPage
@@ -148,9 +210,9 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuItem21 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem22 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label33 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DetailLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp06 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents Label34 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetCategoryLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LookUp07 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ToolbarButton29 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents MenuItem24 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton30 As DevExpress.XtraBars.BarButtonItem
@@ -246,7 +308,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents MenuItem54 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label45 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUp02 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents CardGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView03 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton14 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MenuItem55 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarButton56 As DevExpress.XtraBars.BarButtonItem
@@ -292,7 +354,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents TextEdit58 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label47 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUp03 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents LinesView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView04 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton16 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton17 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MenuItem63 As System.Windows.Forms.ToolStripMenuItem
@@ -311,7 +373,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents TabPage05 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents Label48 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SearchLookUp04 As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents ItemsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView05 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents TextEdit59 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label49 As DevExpress.XtraEditors.LabelControl

@@ -40,7 +40,7 @@ Partial Class RecordEditorForm15
     Friend WithEvents NotesMemo As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents StatusLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents StatusCaptionLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetTypeLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TypeLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TypeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LocationLookUp As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LocationLabel As DevExpress.XtraEditors.LabelControl
@@ -70,4 +70,8 @@ Partial Class RecordEditorForm15
     Friend WithEvents RegionGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RegionLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dttLavorazione As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbTipologiaLavorazione As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LinkedLookUp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents DateEdit As DevExpress.XtraEditors.DateEdit
 End Class

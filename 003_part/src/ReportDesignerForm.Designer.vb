@@ -17,6 +17,4 @@ Partial Public Class ReportDesignerForm
 
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
-
-    Friend WithEvents SaveFileItem As DevExpress.XtraReports.UserDesigner.CommandBarItem
 End Class

@@ -48,7 +48,7 @@ Partial Public NotInheritable Class SettingsForm2
         ' No editor is cleared first. Each block below leaves its editor as it was when the
         ' element is absent or its text will not convert, so a partial file is merged into
         ' whatever the window already shows. An absent element makes root.Element return Nothing,
-        ' and the .Value access then throws. The five lookups from here, LookUpEdit2 and Lookup1
+        ' and the .Value access then throws. The five lookups from here, _lookUpEdit2 and Lookup1
         ' report that failure in an error box. All other fields fail silently.
         Try
             ServerSearchLookUp.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144216835)).Value)
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class SettingsForm2
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
-            _lookUpEdit15.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144112021)).Value)
+            _lookUpEdit1.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144112021)).Value)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            _lookUpEdit16.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143058849)).Value)
+            _lookUpEdit2.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143058849)).Value)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -131,13 +131,13 @@ Partial Public NotInheritable Class SettingsForm2
             ' Boolean.Parse accepts "true" or "false" in any case, with surrounding spaces, so "
             ' TRUE " gives True. "1", "yes" or an empty value throw, and the checkbox stays as it
             ' was. This holds for every Checked assignment below.
-            chkHideOnWebsite.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144344265)).Value)
+            GetSecondCheckEdit.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144344265)).Value)
         Catch ex As Exception
         End Try
         Try
-            ' Any exception thrown from inside ApplyOption is also swallowed here. This load
+            ' Any exception thrown from inside RefreshPrimaryList is also swallowed here. This load
             ' cannot tell a missing element apart from a failure in that call.
-            ApplyOption(root.Element(CallerVerifier.GetString2(-1143057715)).Value.ToString)
+            RefreshPrimaryList(root.Element(CallerVerifier.GetString2(-1143057715)).Value.ToString)
         Catch ex As Exception
         End Try
         Try
@@ -160,9 +160,9 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ' As with ApplyOption, an exception raised inside ApplySecondOption ends silently in
+            ' As with RefreshPrimaryList, an exception raised inside RefreshSecondaryList ends silently in
             ' this Catch.
-            ApplySecondOption(root.Element(CallerVerifier.GetString2(-1144204765)).Value)
+            RefreshSecondaryList(root.Element(CallerVerifier.GetString2(-1144204765)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            _textEdit44.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059553)).Value)
+            OptionTextEdit1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059553)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -179,11 +179,11 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            textEdit124.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059529)).Value)
+            GetTwentyFirstTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059529)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit112.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059581)).Value)
+            OptionTextEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143059581)).Value)
         Catch ex As Exception
         End Try
 
@@ -224,35 +224,35 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            textEdit135.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057512)).Value)
+            GetTextEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057512)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit137.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057556)).Value)
+            GetTextEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057556)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit115.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057547)).Value)
+            OptionTextEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057547)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit136.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057575)).Value)
+            GetTextEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057575)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit116.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057618)).Value)
+            OptionTextEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057618)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit148.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057280)).Value)
+            _textEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057280)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit117.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057264)).Value)
+            OptionTextEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057264)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057305)).Value)
+            GetSpinEdit292.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057305)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -261,19 +261,19 @@ Partial Public NotInheritable Class SettingsForm2
             ' is assigned. Only a missing element leaves a colour editor unchanged. "Red" loads as
             ' red, but "#FF0000" or "255, 0, 0" becomes the zero colour. This applies to every
             ' FromName assignment below.
-            textEdit149.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057320)).Value)
+            _colorEdit41.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057320)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit150.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057292)).Value)
+            _colorEdit36.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057292)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit151.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057364)).Value)
+            _colorEdit38.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057364)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit26.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057353)).Value)
+            GetCheckEdit402.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057353)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -289,110 +289,110 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            textEdit138.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057408)).Value)
+            _colorEdit52.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057408)).Value)
         Catch ex As Exception
         End Try
         Try
-            ColorPicker1.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056917)).Value)
+            OptionColorEdit1.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056917)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit139.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056898)).Value)
+            _colorEdit54.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056898)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit23.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056960)).Value)
+            _checkEdit44.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056960)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit140.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057653)).Value)
+            GetTextEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057653)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit141.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057647)).Value)
+            GetTextEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057647)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057154)).Value)
+            GetSpinEdit142.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057154)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit142.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056944)).Value)
+            _colorEdit58.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056944)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit143.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056968)).Value)
+            _colorEdit62.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056968)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit144.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057024)).Value)
+            _colorEdit60.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057024)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit24.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057041)).Value)
+            _checkEdit45.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057041)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit125.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056176)).Value)
+            GetNineteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056176)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit126.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056219)).Value)
+            GetEighteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056219)).Value)
         Catch ex As Exception
         End Try
         Try
-            PriceSpinEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056247)).Value)
+            GetFirstSpinEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056247)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit127.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056237)).Value)
+            GetFirstColorEdit.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056237)).Value)
         Catch ex As Exception
         End Try
         Try
-            ColorPicker2.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056284)).Value)
+            OptionColorEdit7.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056284)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit128.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056307)).Value)
+            GetSecondColorEdit.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056307)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit44.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056299)).Value)
+            GetFirstCheckEdit.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056299)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit146.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057028)).Value)
+            _colorEdit46.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057028)).Value)
         Catch ex As Exception
         End Try
         Try
-            ColorPicker3.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057087)).Value)
+            OptionColorEdit2.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057087)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit147.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057066)).Value)
+            _colorEdit48.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057066)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit25.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057094)).Value)
+            _checkEdit43.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143057094)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            textEdit145.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057191)).Value)
+            _textEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057191)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit118.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057239)).Value)
+            OptionTextEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057239)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057224)).Value)
+            _spinEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057224)).Value)
         Catch ex As Exception
         End Try
         Try
             ' EditValue receives the raw string here, not an Integer. The stored type differs from
             ' the Integer.Parse fields around it, and an empty element clears the editor.
-            textEdit152.EditValue = root.Element(CallerVerifier.GetString2(-1143057100)).Value
+            GetFirstTextEdit.EditValue = root.Element(CallerVerifier.GetString2(-1143057100)).Value
         Catch ex As Exception
         End Try
         Try
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            _textEdit119.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057826)).Value)
+            OptionTextEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143057826)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -408,125 +408,125 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            textEdit153.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057121)).Value)
+            GetColorEdit65.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143057121)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit154.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056672)).Value)
+            GetColorEdit69.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056672)).Value)
         Catch ex As Exception
         End Try
         Try
-            ColorPicker4.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056695)).Value)
+            OptionColorEdit3.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143056695)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit27.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056687)).Value)
+            GetCheckEdit64.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143056687)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit155.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261475)).Value)
+            _textEdit76.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261475)).Value)
         Catch ex As Exception
         End Try
         Try
-            textEdit156.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261531)).Value)
+            _textEdit74.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261531)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261556)).Value)
+            _spinEdit81.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144261556)).Value)
         Catch ex As Exception
         End Try
         Try
-            TextEdit19.EditValue = root.Element(CallerVerifier.GetString2(-1144261547)).Value
-        Catch ex As Exception
-        End Try
-
-        Try
-            textEdit157.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144261571)).Value)
+            _textEdit19.EditValue = root.Element(CallerVerifier.GetString2(-1144261547)).Value
         Catch ex As Exception
         End Try
 
         Try
-            checkEdit28.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144261627)).Value)
+            GetColorEdit78.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144261571)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit122.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056893)).Value)
+            GetCheckEdit80.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144261627)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            PathTextBox.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056877)).Value)
+            OptionTextEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056893)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ExportTextBox.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056403)).Value)
+            GetFifthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056877)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ExtraTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056397)).Value)
+            GetFourthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056403)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ExtraTextEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056446)).Value)
+            GetThirdTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056397)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ExtraTextEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056431)).Value)
+            GetSecondTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056446)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056475)).Value)
+            GetTwelfthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056431)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056498)).Value)
+            GetEleventhTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056475)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056486)).Value)
+            OptionTextEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056498)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            txtAliasDisplay.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056534)).Value)
+            OptionTextEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056486)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056517)).Value)
+            GetEighthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056534)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056565)).Value)
+            OptionTextEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056517)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056572)).Value)
+            OptionTextEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056565)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056593)).Value)
+            OptionTextEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056572)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            txtAliasItmcode.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056587)).Value)
+            OptionTextEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056593)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            txtPriceSaleMin.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056635)).Value)
+            GetFourteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056587)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            GetThirteenthTextEdit.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143056635)).Value)
         Catch ex As Exception
         End Try
 
@@ -566,7 +566,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            textEdit129.Text = root.Element(CallerVerifier.GetString2(-1143056325)).Value
+            GetTwentySecondTextEdit.Text = root.Element(CallerVerifier.GetString2(-1143056325)).Value
         Catch ex As Exception
         End Try
 
@@ -576,7 +576,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            textEdit130.Text = root.Element(CallerVerifier.GetString2(-1143055895)).Value
+            GetTwentyThirdTextEdit.Text = root.Element(CallerVerifier.GetString2(-1143055895)).Value
         Catch ex As Exception
         End Try
 
@@ -621,12 +621,12 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit1.Text = root.Element(CallerVerifier.GetString2(-1143055456)).Value
+            _textEdit1.Text = root.Element(CallerVerifier.GetString2(-1143055456)).Value
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit2.Text = root.Element(CallerVerifier.GetString2(-1143055474)).Value
+            _textEdit2.Text = root.Element(CallerVerifier.GetString2(-1143055474)).Value
         Catch ex As Exception
         End Try
 
@@ -636,7 +636,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit3.Text = root.Element(CallerVerifier.GetString2(-1143055541)).Value
+            _textEdit3.Text = root.Element(CallerVerifier.GetString2(-1143055541)).Value
         Catch ex As Exception
         End Try
 
@@ -736,7 +736,7 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit4.Text = root.Element(CallerVerifier.GetString2(-1143055223)).Value
+            _textEdit4.Text = root.Element(CallerVerifier.GetString2(-1143055223)).Value
         Catch ex As Exception
         End Try
 
@@ -745,17 +745,17 @@ Partial Public NotInheritable Class SettingsForm2
             ' A missing element still throws before the helper is called. How non-numeric text is
             ' handled is left to AppHelper.ParseIntOrDefault, unlike the Integer.Parse fields
             ' around it.
-            NumberEdit55.EditValue = AppHelper.ParseIntOrDefault(root.Element(CallerVerifier.GetString2(-1144010648)).Value)
+            OptionLookUpEdit5.EditValue = AppHelper.ParseIntOrDefault(root.Element(CallerVerifier.GetString2(-1144010648)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010628)).Value)
+            _checkEdit1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010628)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit2.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143055242)).Value)
+            _checkEdit2.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143055242)).Value)
         Catch ex As Exception
         End Try
 
@@ -765,27 +765,27 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010620)).Value)
+            OptionTextEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010620)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker5.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055269)).Value)
+            OptionColorEdit8.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055269)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker6.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055326)).Value)
+            OptionColorEdit9.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143055326)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143055352)).Value)
+            OptionTextEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143055352)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit5.Text = root.Element(CallerVerifier.GetString2(-1143055338)).Value
+            _textEdit5.Text = root.Element(CallerVerifier.GetString2(-1143055338)).Value
         Catch ex As Exception
         End Try
 
@@ -795,159 +795,159 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            TextEdit6.Text = root.Element(CallerVerifier.GetString2(-1143054427)).Value
+            _textEdit6.Text = root.Element(CallerVerifier.GetString2(-1143054427)).Value
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit7.Text = root.Element(CallerVerifier.GetString2(-1143054456)).Value
+            _textEdit7.Text = root.Element(CallerVerifier.GetString2(-1143054456)).Value
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit8.Text = root.Element(CallerVerifier.GetString2(-1143054488)).Value
+            _textEdit8.Text = root.Element(CallerVerifier.GetString2(-1143054488)).Value
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit3.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143054514)).Value)
+            _checkEdit3.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143054514)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit9.Text = root.Element(CallerVerifier.GetString2(-1143054512)).Value
+            _textEdit9.Text = root.Element(CallerVerifier.GetString2(-1143054512)).Value
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054532)).Value)
+            OptionTextEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054532)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054585)).Value)
+            OptionTextEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143054585)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070487)).Value)
+            OptionSpinEdit1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070487)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker7.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070479)).Value)
+            OptionColorEdit4.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070479)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker8.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070504)).Value)
+            OptionColorEdit5.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070504)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker9.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070553)).Value)
-        Catch ex As Exception
-        End Try
-
-
-        Try
-            CheckEdit4.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070579)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            CheckEdit5.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070575)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            CheckEdit6.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070599)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            _lookUpEdit17.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070644)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            LookUpEdit4.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070673)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            TextEdit10.Text = root.Element(CallerVerifier.GetString2(-1143070209)).Value
-        Catch ex As Exception
-        End Try
-
-        Try
-            CheckEdit7.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070260)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            CheckEdit8.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070249)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            NumberEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070286)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            NumberEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070311)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            NumberEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070361)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            ColorPicker10.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070397)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            ColorPicker11.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070380)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            ColorPicker12.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070403)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            CheckEdit9.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070459)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            TextEdit11.Text = root.Element(CallerVerifier.GetString2(-1143069973)).Value
-        Catch ex As Exception
-        End Try
-
-        Try
-            LookUpEdit5.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069956)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            CheckEdit10.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069991)).Value)
+            OptionColorEdit6.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070553)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            NumberEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070042)).Value)
+            _checkEdit4.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070579)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070032)).Value)
+            _checkEdit5.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070575)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _checkEdit6.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070599)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _lookUpEdit3.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070644)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _lookUpEdit4.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143070673)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _textEdit10.Text = root.Element(CallerVerifier.GetString2(-1143070209)).Value
+        Catch ex As Exception
+        End Try
+
+        Try
+            _checkEdit7.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070260)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _checkEdit8.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070249)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionTextEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070286)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionTextEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070311)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionSpinEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070361)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionColorEdit10.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070397)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionColorEdit11.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070380)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionColorEdit12.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070403)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _checkEdit9.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143070459)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _textEdit11.Text = root.Element(CallerVerifier.GetString2(-1143069973)).Value
+        Catch ex As Exception
+        End Try
+
+        Try
+            _lookUpEdit5.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069956)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _checkEdit10.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069991)).Value)
+        Catch ex As Exception
+        End Try
+
+
+        Try
+            OptionTextEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070042)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            OptionTextEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070032)).Value)
         Catch ex As Exception
         End Try
 
@@ -957,240 +957,240 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            NumberEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070108)).Value)
+            OptionTextEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070108)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070131)).Value)
+            OptionTextEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070131)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            NumberEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070123)).Value)
+            OptionSpinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070123)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker13.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070157)).Value)
+            OptionColorEdit13.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070157)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker14.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070202)).Value)
+            OptionColorEdit14.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143070202)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker15.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069719)).Value)
+            OptionColorEdit15.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069719)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            CheckEdit11.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069709)).Value)
+            _checkEdit11.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069709)).Value)
         Catch ex As Exception
         End Try
 
 
 
         Try
-            TextEdit12.Text = root.Element(CallerVerifier.GetString2(-1143069757)).Value
+            _textEdit12.Text = root.Element(CallerVerifier.GetString2(-1143069757)).Value
         Catch ex As Exception
         End Try
 
         Try
-            _lookUpEdit13.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069783)).Value)
+            _lookUpEdit6.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069783)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069776)).Value)
+            OptionTextEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069776)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069797)).Value)
+            OptionTextEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069797)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit13.Text = root.Element(CallerVerifier.GetString2(-1143069843)).Value
+            _textEdit13.Text = root.Element(CallerVerifier.GetString2(-1143069843)).Value
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069834)).Value)
+            OptionTextEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069834)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070671)).Value)
+            OptionTextEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070671)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070716)).Value)
+            OptionTextEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143070716)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit40.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069882)).Value)
+            _checkEdit12.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069882)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _lookUpEdit14.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144342837)).Value)
+            _lookUpEdit7.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144342837)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit14.Text = root.Element(CallerVerifier.GetString2(-1143070226)).Value
+            _textEdit14.Text = root.Element(CallerVerifier.GetString2(-1143070226)).Value
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069910)).Value)
+            OptionTextEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069910)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069889)).Value)
+            OptionTextEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069889)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069949)).Value)
+            OptionSpinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069949)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker16.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069931)).Value)
+            OptionColorEdit16.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069931)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            ColorPicker17.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069442)).Value)
+            OptionColorEdit17.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069442)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            ColorPicker18.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069497)).Value)
+            OptionColorEdit18.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143069497)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit41.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069521)).Value)
+            _checkEdit13.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143069521)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            LookUpEdit8.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069507)).Value)
+            _lookUpEdit8.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143069507)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit11.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068401)).Value)
+            GetCheckEdit66.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068401)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit56.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069542)).Value)
+            _spinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069542)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit57.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069590)).Value)
+            _spinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069590)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit58.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069569)).Value)
+            _spinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069569)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069629)).Value)
+            OptionSpinEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069629)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069609)).Value)
+            OptionSpinEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069609)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit59.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069659)).Value)
+            _spinEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069659)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit60.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069685)).Value)
+            _spinEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069685)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit61.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069672)).Value)
+            _spinEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069672)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit62.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069202)).Value)
+            _spinEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069202)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit63.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069188)).Value)
+            _spinEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069188)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit64.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069245)).Value)
+            _spinEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069245)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit65.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069231)).Value)
+            _spinEdit3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069231)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit66.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069280)).Value)
+            _spinEdit2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069280)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069259)).Value)
+            OptionSpinEdit4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069259)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit67.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069286)).Value)
+            GetSpin11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069286)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit68.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069330)).Value)
+            GetSpin10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069330)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit69.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069316)).Value)
+            _spinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069316)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit70.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069376)).Value)
+            GetSpin9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069376)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit75.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069355)).Value)
+            GetSpin3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069355)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit74.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069380)).Value)
+            GetSpin4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069380)).Value)
         Catch ex As Exception
         End Try
 
@@ -1205,81 +1205,81 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
         Try
-            spinEdit76.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068931)).Value)
+            _spinEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068931)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit77.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068989)).Value)
+            _spinEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068989)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068970)).Value)
+            _spinEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068970)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068993)).Value)
+            _spinEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068993)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069044)).Value)
+            _spinEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069044)).Value)
         Catch ex As Exception
         End Try
         Try
-            _spinEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069040)).Value)
-        Catch ex As Exception
-        End Try
-
-        Try
-            spinEdit11.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069084)).Value)
+            _spinEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069040)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069068)).Value)
+            _spinEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069084)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069094)).Value)
+            _spinEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069068)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069144)).Value)
+            _spinEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069094)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069123)).Value)
+            OptionSpinEdit6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069144)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069181)).Value)
+            _spinEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069123)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069168)).Value)
+            OptionSpinEdit7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069181)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068698)).Value)
+            _spinEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143069168)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068722)).Value)
+            _spinEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068698)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068713)).Value)
+            OptionSpinEdit8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068722)).Value)
+        Catch ex As Exception
+        End Try
+
+        Try
+            _spinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068713)).Value)
         Catch ex As Exception
         End Try
 
@@ -1306,143 +1306,143 @@ Partial Public NotInheritable Class SettingsForm2
 
 
         Try
-            CheckEdit14.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068904)).Value)
+            _checkEdit14.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068904)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            _checkEdit12.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068445)).Value)
+            _checkEdit35.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068445)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit13.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068427)).Value)
+            _checkEdit33.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068427)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit14.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068449)).Value)
+            _checkEdit34.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068449)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit15.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068509)).Value)
+            _checkEdit40.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068509)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit16.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068489)).Value)
+            _checkEdit39.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068489)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _checkEdit17.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068518)).Value)
+            _checkEdit38.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068518)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            checkEdit20.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068562)).Value)
+            _checkEdit37.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068562)).Value)
         Catch ex As Exception
         End Try
 
 
         Try
-            checkEdit43.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144517526)).Value)
+            _checkEdit41.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144517526)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068558)).Value)
+            OptionSpinEdit9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068558)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            textEdit131.Text = root.Element(CallerVerifier.GetString2(-1143068584)).Value
+            _textEdit45.Text = root.Element(CallerVerifier.GetString2(-1143068584)).Value
         Catch ex As Exception
         End Try
 
         Try
-            textEdit133.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068616)).Value)
+            _textEdit48.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068616)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            textEdit134.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068657)).Value)
+            _textEdit46.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068657)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            GetLookUpEdit51.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143068642)).Value)
+            lookUpEdit51.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143068642)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit20.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068185)).Value)
+            _spinEdit54.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068185)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068222)).Value)
+            OptionSpinEdit10.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068222)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            checkEdit46.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068256)).Value)
+            GetCheckEdit56.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068256)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            checkEdit45.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068278)).Value)
+            GetCheckEdit57.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143068278)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit21.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068259)).Value)
+            _spinEdit61.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068259)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            _textEdit33.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068318)).Value)
+            OptionSpinEdit14.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068318)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068341)).Value)
+            GetSpin12.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068341)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068333)).Value)
+            GetSpin13.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068333)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            TextEdit15.Text = root.Element(CallerVerifier.GetString2(-1143068359)).Value
+            _textEdit15.Text = root.Element(CallerVerifier.GetString2(-1143068359)).Value
         Catch ex As Exception
         End Try
 
         Try
-            checkEdit21.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143058869)).Value)
+            GetCheckEdit65.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143058869)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit18.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1142061376)).Value)
+            _spinEdit67.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1142061376)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            spinEdit19.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068751)).Value)
+            GetSpin2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068751)).Value)
         Catch ex As Exception
         End Try
 
         Try
-            textEdit132.Text = root.Element(CallerVerifier.GetString2(-1143068122)).Value
+            _textEdit70.Text = root.Element(CallerVerifier.GetString2(-1143068122)).Value
         Catch ex As Exception
         End Try
         Try
-            TextEdit16.Text = root.Element(CallerVerifier.GetString2(-1143068148)).Value
+            _textEdit16.Text = root.Element(CallerVerifier.GetString2(-1143068148)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1454,15 +1454,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            spinEdit71.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067925)).Value)
+            GetSpin8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067925)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit72.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067906)).Value)
+            GetSpin7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067906)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit24.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067977)).Value)
+            _spinEdit71.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067977)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1474,19 +1474,19 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            spinEdit73.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068085)).Value)
+            GetSpin6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068085)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit34.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068067)).Value)
+            OptionSpinEdit5.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143068067)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302082)).Value)
+            OptionTextEdit35.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302082)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302130)).Value)
+            OptionTextEdit36.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302130)).Value)
         Catch ex As Exception
         End Try
 
@@ -1503,7 +1503,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ColorPicker19.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144302182)).Value)
+            OptionColorEdit19.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1144302182)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1519,7 +1519,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            _textEdit37.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302249)).Value)
+            OptionSpinEdit15.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144302249)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1591,11 +1591,11 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            _textEdit38.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067718)).Value)
+            OptionTextEdit22.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067718)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit39.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067724)).Value)
+            OptionTextEdit23.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067724)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1631,7 +1631,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            ColorPicker20.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143067403)).Value)
+            OptionColorEdit20.Color = Color.FromName(root.Element(CallerVerifier.GetString2(-1143067403)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1679,27 +1679,27 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            spinEdit25.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067247)).Value)
+            Spin6.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067247)).Value)
         Catch ex As Exception
         End Try
         Try
-            _textEdit41.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067271)).Value)
+            OptionSpinEdit16.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067271)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit26.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067321)).Value)
+            Spin4.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067321)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit27.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067357)).Value)
+            Spin3.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067357)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit28.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067379)).Value)
+            Spin1.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067379)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit29.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066904)).Value)
+            Spin2.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066904)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1719,7 +1719,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            _textEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067037)).Value)
+            OptionTextEdit37.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143067037)).Value)
         Catch ex As Exception
         End Try
         Try
@@ -1757,7 +1757,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit20.EditValue = root.Element(CallerVerifier.GetString2(-1143066698)).Value
+            _textEdit20.EditValue = root.Element(CallerVerifier.GetString2(-1143066698)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1765,7 +1765,7 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            TextEdit21.EditValue = root.Element(CallerVerifier.GetString2(-1143066753)).Value
+            _textEdit21.EditValue = root.Element(CallerVerifier.GetString2(-1143066753)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1789,15 +1789,15 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            _textEdit106.EditValue = root.Element(CallerVerifier.GetString2(-1143066410)).Value
+            _textEdit22.EditValue = root.Element(CallerVerifier.GetString2(-1143066410)).Value
         Catch ex As Exception
         End Try
         Try
-            _textEdit110.EditValue = root.Element(CallerVerifier.GetString2(-1143066440)).Value
+            _textEdit23.EditValue = root.Element(CallerVerifier.GetString2(-1143066440)).Value
         Catch ex As Exception
         End Try
         Try
-            _textEdit111.EditValue = root.Element(CallerVerifier.GetString2(-1143066494)).Value
+            _textEdit24.EditValue = root.Element(CallerVerifier.GetString2(-1143066494)).Value
         Catch ex As Exception
         End Try
         Try
@@ -1813,27 +1813,27 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
         End Try
         Try
-            spinEdit30.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066538)).Value)
+            Spin7.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066538)).Value)
         Catch ex As Exception
         End Try
         Try
-            chkIsNotDiscount.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066588)).Value)
+            Check1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066588)).Value)
         Catch ex As Exception
         End Try
         Try
-            spinEdit31.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066617)).Value)
+            Spin8.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066617)).Value)
         Catch ex As Exception
         End Try
         Try
-            ChEd_BarkodTamamenYapistirIsareti.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066608)).Value)
+            Check3.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066608)).Value)
         Catch ex As Exception
         End Try
         Try
-            ChEd_BarkodTamamenYapisma.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066140)).Value)
+            Check2.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066140)).Value)
         Catch ex As Exception
         End Try
         Try
-            checkEdit22.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066124)).Value)
+            Check4.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1143066124)).Value)
         Catch ex As Exception
         End Try
 
@@ -1842,7 +1842,7 @@ Partial Public NotInheritable Class SettingsForm2
         ' integer, control jumps to the outer Catch. The splash form is closed, the error is
         ' shown, and no field from Lookup2 to ProviderTextEdit is loaded.
         Try
-            spinEdit32.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066184)).Value)
+            Spin9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066184)).Value)
             Try
                 ' Lookup2 is the only field whose Catch supplies a fallback. Absent or non-integer
                 ' text sets it to 1 instead of keeping its previous value, so "abc" gives 1. It
@@ -1863,7 +1863,7 @@ Partial Public NotInheritable Class SettingsForm2
             Try
                 ' Everything from here to ProviderTextEdit sits inside the outer Try. These fields
                 ' load only when Spin9 did.
-                _textEdit113.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
+                OptionTextEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1871,7 +1871,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                _textEdit114.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010515)).Value)
+                OptionSpinEdit17.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010515)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1887,7 +1887,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                checkEdit42.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010571)).Value)
+                GetCheck1.Checked = Boolean.Parse(root.Element(CallerVerifier.GetString2(-1144010571)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1895,7 +1895,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                TextEdit17.Text = root.Element(CallerVerifier.GetString2(-1143066260)).Value
+                _textEdit17.Text = root.Element(CallerVerifier.GetString2(-1143066260)).Value
             Catch ex As Exception
             End Try
             Try
@@ -1923,7 +1923,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                LookUpEdit9.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143066359)).Value)
+                _lookUpEdit9.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1143066359)).Value)
             Catch ex As Exception
             End Try
             Try
@@ -1931,7 +1931,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
             Try
-                TextEdit18.Text = root.Element(CallerVerifier.GetString2(-1143065883)).Value
+                _textEdit18.Text = root.Element(CallerVerifier.GetString2(-1143065883)).Value
             Catch ex As Exception
             End Try
             Try

@@ -16,2256 +16,546 @@ Partial NotInheritable Class SettingsForm2
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' The designer's layout for this form is not in the source, only its control fields. This
-    ''' creates every declared control in the plainest layout that shows it: bars and bar items on
-    ''' the first bar manager, tab pages on their tab control, each grid view in its grid, menu
-    ''' items in their context menu, and the other controls in one scrolling flow panel.
-    ''' </summary>
+    ' No piece holds the designer's layout of this form: these are the controls its code uses, the
+    ' bar items on the first bar, and the other controls in one scrolling panel.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.tabPage14 = New DevExpress.XtraTab.XtraTabPage()
-        Me.groupControl41 = New DevExpress.XtraEditors.GroupControl()
-        Me.label97 = New Windows.Forms.Label()
-        Me.spinEdit56 = New DevExpress.XtraEditors.SpinEdit()
-        Me.textEdit124 = New DevExpress.XtraEditors.TextEdit()
-        Me.colorEdit43 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit44 = New DevExpress.XtraEditors.ColorEdit()
-        Me.textEdit125 = New DevExpress.XtraEditors.TextEdit()
-        Me.colorEdit45 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label98 = New Windows.Forms.Label()
-        Me.textEdit126 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit57 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit58 = New DevExpress.XtraEditors.SpinEdit()
-        Me.textEdit127 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit59 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit60 = New DevExpress.XtraEditors.SpinEdit()
-        Me.textEdit128 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit61 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label99 = New Windows.Forms.Label()
-        Me.textEdit129 = New DevExpress.XtraEditors.TextEdit()
-        Me.colorEdit46 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit47 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit48 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit49 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit50 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label100 = New Windows.Forms.Label()
-        Me.colorEdit51 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit52 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit53 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit54 = New DevExpress.XtraEditors.ColorEdit()
-        Me.colorEdit55 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label101 = New Windows.Forms.Label()
-        Me.label102 = New Windows.Forms.Label()
-        Me.colorEdit56 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label103 = New Windows.Forms.Label()
-        Me.colorEdit57 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label104 = New Windows.Forms.Label()
-        Me.colorEdit58 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label105 = New Windows.Forms.Label()
-        Me.colorEdit59 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label106 = New Windows.Forms.Label()
-        Me.colorEdit60 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label107 = New Windows.Forms.Label()
-        Me.groupControl42 = New DevExpress.XtraEditors.GroupControl()
-        Me.label108 = New Windows.Forms.Label()
-        Me.textEdit130 = New DevExpress.XtraEditors.TextEdit()
-        Me.label109 = New Windows.Forms.Label()
-        Me.textEdit131 = New DevExpress.XtraEditors.TextEdit()
-        Me.label110 = New Windows.Forms.Label()
-        Me.textEdit132 = New DevExpress.XtraEditors.TextEdit()
-        Me.groupControl43 = New DevExpress.XtraEditors.GroupControl()
-        Me.label111 = New Windows.Forms.Label()
-        Me.textEdit133 = New DevExpress.XtraEditors.TextEdit()
-        Me.label112 = New Windows.Forms.Label()
-        Me.textEdit134 = New DevExpress.XtraEditors.TextEdit()
-        Me.label113 = New Windows.Forms.Label()
-        Me.textEdit135 = New DevExpress.XtraEditors.TextEdit()
-        Me.label114 = New Windows.Forms.Label()
-        Me.textEdit136 = New DevExpress.XtraEditors.TextEdit()
-        Me.label115 = New Windows.Forms.Label()
-        Me.textEdit137 = New DevExpress.XtraEditors.TextEdit()
-        Me.label116 = New Windows.Forms.Label()
-        Me.textEdit138 = New DevExpress.XtraEditors.TextEdit()
-        Me.groupControl44 = New DevExpress.XtraEditors.GroupControl()
-        Me.spinEdit62 = New DevExpress.XtraEditors.SpinEdit()
-        Me.simpleButton57 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit139 = New DevExpress.XtraEditors.TextEdit()
-        Me.Combo1 = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.checkEdit42 = New DevExpress.XtraEditors.CheckEdit()
-        Me.label117 = New Windows.Forms.Label()
-        Me.label118 = New Windows.Forms.Label()
-        Me.spinEdit63 = New DevExpress.XtraEditors.SpinEdit()
-        Me.checkEdit43 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit44 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit45 = New DevExpress.XtraEditors.CheckEdit()
-        Me.Lookup2 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.label119 = New Windows.Forms.Label()
-        Me.GetLookUpEdit51 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.labelControl128 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl129 = New DevExpress.XtraEditors.LabelControl()
-        Me.label120 = New Windows.Forms.Label()
-        Me.spinEdit64 = New DevExpress.XtraEditors.SpinEdit()
-        Me.textEdit140 = New DevExpress.XtraEditors.TextEdit()
-        Me.simpleButton58 = New DevExpress.XtraEditors.SimpleButton()
-        Me.groupControl45 = New DevExpress.XtraEditors.GroupControl()
-        Me.label121 = New System.Windows.Forms.Label()
-        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.colorEdit61 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label122 = New System.Windows.Forms.Label()
-        Me.checkEdit46 = New DevExpress.XtraEditors.CheckEdit()
-        Me.colorEdit62 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label123 = New System.Windows.Forms.Label()
-        Me.colorEdit63 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label124 = New System.Windows.Forms.Label()
-        Me.spinEdit65 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label125 = New System.Windows.Forms.Label()
-        Me.textEdit141 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl130 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit142 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl131 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton59 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit143 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit66 = New DevExpress.XtraEditors.SpinEdit()
-        Me.labelControl133 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton60 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit144 = New DevExpress.XtraEditors.TextEdit()
-        Me.tabPage15 = New DevExpress.XtraTab.XtraTabPage()
-        Me.groupControl46 = New DevExpress.XtraEditors.GroupControl()
-        Me.spinEdit67 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label126 = New System.Windows.Forms.Label()
-        Me.simpleButton61 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit145 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit68 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label127 = New System.Windows.Forms.Label()
-        Me.simpleButton62 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit146 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit69 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label128 = New System.Windows.Forms.Label()
-        Me.simpleButton63 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit147 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit70 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label129 = New System.Windows.Forms.Label()
-        Me.simpleButton64 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit148 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit71 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label130 = New System.Windows.Forms.Label()
-        Me.simpleButton65 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit149 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit72 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label131 = New System.Windows.Forms.Label()
-        Me.simpleButton66 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit150 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit73 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label132 = New System.Windows.Forms.Label()
-        Me.simpleButton67 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit151 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit74 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit75 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label133 = New System.Windows.Forms.Label()
-        Me.simpleButton68 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit152 = New DevExpress.XtraEditors.TextEdit()
-        Me.label134 = New System.Windows.Forms.Label()
-        Me.simpleButton69 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit153 = New DevExpress.XtraEditors.TextEdit()
-        Me.label135 = New System.Windows.Forms.Label()
-        Me.textEdit154 = New DevExpress.XtraEditors.TextEdit()
-        Me.label136 = New System.Windows.Forms.Label()
-        Me.textEdit155 = New DevExpress.XtraEditors.TextEdit()
-        Me.label137 = New System.Windows.Forms.Label()
-        Me.textEdit156 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit76 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit77 = New DevExpress.XtraEditors.SpinEdit()
-        Me.labelControl134 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl135 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl136 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit157 = New DevExpress.XtraEditors.TextEdit()
-        Me.groupControl47 = New DevExpress.XtraEditors.GroupControl()
-        Me.GetFirstLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me.labelControl137 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit78 = New DevExpress.XtraEditors.LookUpEdit()
         Me.NameTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.NameLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.TitleTextBox2 = New DevExpress.XtraEditors.TextEdit()
-        Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.MainTabControl = New DevExpress.XtraTab.XtraTabControl()
-        Me.GeneralTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
-        Me.MainBar = New DevExpress.XtraBars.Bar()
-        Me.SecondaryBar = New DevExpress.XtraBars.Bar()
-        Me.SaveButtonItem = New DevExpress.XtraBars.BarButtonItem()
-        Me.CancelButtonItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.TopDock = New DevExpress.XtraBars.BarDockControl()
         Me.BottomDock = New DevExpress.XtraBars.BarDockControl()
         Me.LeftDock = New DevExpress.XtraBars.BarDockControl()
         Me.RightDock = New DevExpress.XtraBars.BarDockControl()
-        Me.DetailsGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.DetailsTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.ItemsGrid = New DevExpress.XtraGrid.GridControl()
         Me.ItemsGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.CountSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.CountCaptionLabel = New System.Windows.Forms.Label()
         Me.EnabledCheckEdit = New DevExpress.XtraEditors.CheckEdit()
-        Me.HistoryTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.HistoryGrid = New DevExpress.XtraGrid.GridControl()
         Me.HistoryGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.HistoryGroup = New DevExpress.XtraEditors.GroupControl()
         Me.LimitSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.LimitCaptionLabel = New System.Windows.Forms.Label()
-        Me.PathTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.PathLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.UserTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.UserLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.AdvancedTabPage = New DevExpress.XtraTab.XtraTabPage()
         Me.ThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.ThemeLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.LanguageLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetSecondLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me.RegionLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ServerSearchLookUp = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me.ServerGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.ServerLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ProfileLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.ProfileLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SearchTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.SearchLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FilterTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.FilterLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SortLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.ReportTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.ReportGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ReportTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ReportLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ExportTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ExportLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ExportGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ImportTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ImportLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NoteTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.NoteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.NotesGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.DisplayGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.NetworkGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.SecurityGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.AccessGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.BackupTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.ColorGroup = New DevExpress.XtraEditors.GroupControl()
         Me.TimeoutSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.TimeoutCaptionLabel = New System.Windows.Forms.Label()
         Me.RetrySpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.RetryCaptionLabel = New System.Windows.Forms.Label()
         Me.VisibleCheckEdit = New DevExpress.XtraEditors.CheckEdit()
         Me.ColorTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ColorLabel = New DevExpress.XtraEditors.LabelControl()
         Me.FontLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.FontCaptionLabel = New System.Windows.Forms.Label()
-        Me.SizeCaptionLabel = New System.Windows.Forms.Label()
         Me.SizeLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.StyleCaptionLabel = New System.Windows.Forms.Label()
         Me.StyleLookUp = New DevExpress.XtraEditors.LookUpEdit()
         Me.ShowHintCheckEdit = New DevExpress.XtraEditors.CheckEdit()
-        Me.FooterTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me.GetThirdLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.RegionLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.TitleLabel2 = New DevExpress.XtraEditors.LabelControl()
-        Me.SaveButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
         Me.NameTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ActiveCheckEdit = New DevExpress.XtraEditors.CheckEdit()
-        Me.CodeCaptionLabel = New System.Windows.Forms.Label()
-        Me.BrowseButton2 = New DevExpress.XtraEditors.SimpleButton()
         Me.CodeTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.QuantitySpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.QuantityLabel = New System.Windows.Forms.Label()
-        Me.IncrementButton = New DevExpress.XtraEditors.SimpleButton()
         Me.DescriptionTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.SupplierTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.SupplierLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.PriceSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.PriceLabel = New System.Windows.Forms.Label()
-        Me.ResetButton2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.ExtraTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.UnitTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.UnitLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NoteTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.DetailsLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.HintLabel2 = New DevExpress.XtraEditors.LabelControl()
         Me.StockSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.ClearButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ColorTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.WeightSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.SearchButton = New DevExpress.XtraEditors.SimpleButton()
         Me.SizeTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.SizeLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.WeightLabel = New DevExpress.XtraEditors.LabelControl()
         Me.LengthSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.ApplyButton2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.ExtraTextEdit2 = New DevExpress.XtraEditors.TextEdit()
         Me.HeightSpinEdit = New DevExpress.XtraEditors.SpinEdit()
-        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
         Me.ModelTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.RefreshButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.ModelLabel = New DevExpress.XtraEditors.LabelControl()
         Me.CommentTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.ExportButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.CommentLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetFourthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me.GroupLabel = New System.Windows.Forms.Label()
         Me.ProviderTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.ProviderLabel = New DevExpress.XtraEditors.LabelControl()
         Me.StatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.PrintButton = New DevExpress.XtraEditors.SimpleButton()
         Me.LocationTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.LocationLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TagTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.TagLabel = New DevExpress.XtraEditors.LabelControl()
         Me.BatchTextEdit = New DevExpress.XtraEditors.TextEdit()
-        Me.BatchLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.DeleteButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.ExtraTextEdit3 = New DevExpress.XtraEditors.TextEdit()
-        Me.tabPage7 = New DevExpress.XtraTab.XtraTabPage()
-        Me.label8 = New System.Windows.Forms.Label()
-        Me.lookUpEdit8 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.groupControl11 = New DevExpress.XtraEditors.GroupControl()
-        Me.labelControl17 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit12 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl18 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit13 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl19 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit14 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl20 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit15 = New DevExpress.XtraEditors.TextEdit()
-        Me.groupControl12 = New DevExpress.XtraEditors.GroupControl()
-        Me.spinEdit5 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label9 = New System.Windows.Forms.Label()
-        Me.textEdit16 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl21 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit17 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl22 = New DevExpress.XtraEditors.LabelControl()
-        Me.groupControl13 = New DevExpress.XtraEditors.GroupControl()
-        Me.spinEdit6 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label10 = New System.Windows.Forms.Label()
-        Me.textEdit18 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl23 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit19 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl24 = New DevExpress.XtraEditors.LabelControl()
-        Me.tabPage8 = New DevExpress.XtraTab.XtraTabPage()
-        Me.groupControl14 = New DevExpress.XtraEditors.GroupControl()
-        Me.spinEdit7 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label11 = New System.Windows.Forms.Label()
-        Me.textEdit20 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl25 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit21 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl26 = New DevExpress.XtraEditors.LabelControl()
-        Me.groupControl15 = New DevExpress.XtraEditors.GroupControl()
-        Me.colorEdit1 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label12 = New System.Windows.Forms.Label()
-        Me.colorEdit2 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label13 = New System.Windows.Forms.Label()
-        Me.checkEdit4 = New DevExpress.XtraEditors.CheckEdit()
-        Me.colorEdit3 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label14 = New System.Windows.Forms.Label()
-        Me.checkEdit5 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit6 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit7 = New DevExpress.XtraEditors.CheckEdit()
-        Me.colorEdit4 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label15 = New System.Windows.Forms.Label()
-        Me.colorEdit5 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label16 = New System.Windows.Forms.Label()
-        Me.colorEdit6 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label17 = New System.Windows.Forms.Label()
-        Me.colorEdit7 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label18 = New System.Windows.Forms.Label()
-        Me.colorEdit8 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label19 = New System.Windows.Forms.Label()
-        Me.colorEdit9 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label20 = New System.Windows.Forms.Label()
-        Me.colorEdit10 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label21 = New System.Windows.Forms.Label()
-        Me.colorEdit11 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label22 = New System.Windows.Forms.Label()
-        Me.colorEdit12 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label23 = New System.Windows.Forms.Label()
-        Me.checkEdit8 = New DevExpress.XtraEditors.CheckEdit()
-        Me.colorEdit13 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label24 = New System.Windows.Forms.Label()
-        Me.colorEdit14 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label25 = New System.Windows.Forms.Label()
-        Me.colorEdit15 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label26 = New System.Windows.Forms.Label()
-        Me.simpleButton1 = New DevExpress.XtraEditors.SimpleButton()
-        Me.simpleButton2 = New DevExpress.XtraEditors.SimpleButton()
-        Me.simpleButton3 = New DevExpress.XtraEditors.SimpleButton()
-        Me.simpleButton4 = New DevExpress.XtraEditors.SimpleButton()
-        Me.simpleButton5 = New DevExpress.XtraEditors.SimpleButton()
-        Me.tabPage9 = New DevExpress.XtraTab.XtraTabPage()
-        Me.labelControl27 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit9 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.labelControl28 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit80 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.labelControl29 = New DevExpress.XtraEditors.LabelControl()
-        Me.GetLookUpEdit82 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.barButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
-        Me._barButtonItem32 = New DevExpress.XtraBars.BarButtonItem()
-        Me._groupControl16 = New DevExpress.XtraEditors.GroupControl()
-        Me._label27 = New System.Windows.Forms.Label()
-        Me._label28 = New System.Windows.Forms.Label()
-        Me._label29 = New System.Windows.Forms.Label()
-        Me._label30 = New System.Windows.Forms.Label()
-        Me._label31 = New System.Windows.Forms.Label()
-        Me._label32 = New System.Windows.Forms.Label()
-        Me._label33 = New System.Windows.Forms.Label()
-        Me.txtQtyUnit = New System.Windows.Forms.Label()
-        Me._textEdit22 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl30 = New DevExpress.XtraEditors.LabelControl()
-        Me._label35 = New System.Windows.Forms.Label()
-        Me.GetFifthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me._barButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
-        Me.txtAliasDisplay = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl31 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtAliasItmcode = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl118 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceSaleMin = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl113 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceSaleMax = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl114 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceBuyDF = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl35 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceBuyCT = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl36 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPricePV = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl117 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceCTML = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl116 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceDF = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl115 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit32 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl120 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceAgency = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl121 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceNPP = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl122 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceHotNPP = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl43 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceLevel1 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl44 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceLevel2 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl125 = New DevExpress.XtraEditors.LabelControl()
-        Me.txtPriceLevel3 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl126 = New DevExpress.XtraEditors.LabelControl()
-        Me.gcAdShop = New DevExpress.XtraEditors.GroupControl()
-        Me._colorEdit16 = New DevExpress.XtraEditors.ColorEdit()
-        Me.lblBackgroundColor = New System.Windows.Forms.Label()
-        Me._colorEdit17 = New DevExpress.XtraEditors.ColorEdit()
-        Me.lblTextColor = New System.Windows.Forms.Label()
-        Me._colorEdit18 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label38 = New System.Windows.Forms.Label()
-        Me.chkHideOnWebsite = New DevExpress.XtraEditors.CheckEdit()
-        Me.spnPercentDisCountCT = New DevExpress.XtraEditors.SpinEdit()
-        Me.lblPriceCT = New System.Windows.Forms.Label()
-        Me.lblPriceCTCurrency = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl124 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit40 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl127 = New DevExpress.XtraEditors.LabelControl()
-        Me.btnPriceNPP = New DevExpress.XtraEditors.SimpleButton()
-        Me.chkIsNotDiscount = New DevExpress.XtraEditors.CheckEdit()
-        Me.txtPriceFinal = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl49 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit42 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl50 = New DevExpress.XtraEditors.LabelControl()
-        Me.gcAliasUnit = New DevExpress.XtraEditors.GroupControl()
-        Me._label40 = New System.Windows.Forms.Label()
-        Me.GetSixthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
-        Me.lblUom = New System.Windows.Forms.Label()
-        Me.GetLookUp1 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.lblItmGrpCode = New System.Windows.Forms.Label()
-        Me.Lookup1 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.lblItmCategory = New System.Windows.Forms.Label()
-        Me.GetLookUp3 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.lblItmType = New System.Windows.Forms.Label()
-        Me.GetLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._simpleButton7 = New DevExpress.XtraEditors.SimpleButton()
-        Me.txtSkuAlias = New DevExpress.XtraEditors.TextEdit()
-        Me.lblSkuAlias = New DevExpress.XtraEditors.LabelControl()
-        Me.btnAddAliasItem = New DevExpress.XtraEditors.SimpleButton()
-        Me.txtBarcodeAlias = New DevExpress.XtraEditors.TextEdit()
-        Me.btnorderProductAlias = New DevExpress.XtraEditors.SimpleButton()
-        Me.onglet_dash = New DevExpress.XtraEditors.SimpleButton()
-        Me.onglet_dash_txt = New DevExpress.XtraEditors.TextEdit()
-        Me.simpleButton10 = New DevExpress.XtraEditors.SimpleButton()
-        Me.onglet_dashtxt4 = New DevExpress.XtraEditors.TextEdit()
-        Me.onglet_dashtxt3 = New DevExpress.XtraEditors.SimpleButton()
-        Me.onglet_dashtxt2 = New DevExpress.XtraEditors.TextEdit()
-        Me.onglet_dashtxt1 = New DevExpress.XtraEditors.SimpleButton()
-        Me.onglet_dash_lab = New DevExpress.XtraEditors.TextEdit()
-        Me.simpleButton13 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit49 = New DevExpress.XtraEditors.TextEdit()
-        Me.simpleButton14 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit50 = New DevExpress.XtraEditors.TextEdit()
-        Me.simpleButton15 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit51 = New DevExpress.XtraEditors.TextEdit()
-        Me.label45 = New System.Windows.Forms.Label()
-        Me.CompareThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
-        Me.simpleButton16 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit52 = New DevExpress.XtraEditors.TextEdit()
-        Me.appli = New DevExpress.XtraEditors.LabelControl()
-        Me.groupControl19 = New DevExpress.XtraEditors.GroupControl()
-        Me.labelControl53 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton17 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit53 = New DevExpress.XtraEditors.TextEdit()
-        Me.bestwebvendu = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton18 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit54 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl55 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton19 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit55 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl56 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton20 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit56 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl57 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton21 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit57 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl58 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton22 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit58 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl59 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton23 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit59 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl60 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton24 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit60 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl61 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton25 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit61 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl62 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton26 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit62 = New DevExpress.XtraEditors.TextEdit()
-        Me.label46 = New System.Windows.Forms.Label()
-        Me.simpleButton27 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit63 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl63 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton28 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit64 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl64 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton29 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit65 = New DevExpress.XtraEditors.TextEdit()
-        Me.label47 = New System.Windows.Forms.Label()
-        Me.simpleButton30 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit66 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl65 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton31 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit67 = New DevExpress.XtraEditors.TextEdit()
-        Me.barSubItem1 = New DevExpress.XtraBars.BarSubItem()
-        Me.barButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
-        Me._barButtonItem52 = New DevExpress.XtraBars.BarButtonItem()
-        Me._simpleButton32 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit68 = New DevExpress.XtraEditors.TextEdit()
-        Me._label48 = New System.Windows.Forms.Label()
-        Me._simpleButton33 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit69 = New DevExpress.XtraEditors.TextEdit()
-        Me._label49 = New System.Windows.Forms.Label()
-        Me._groupControl20 = New DevExpress.XtraEditors.GroupControl()
-        Me._labelControl66 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit70 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit71 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl67 = New DevExpress.XtraEditors.LabelControl()
-        Me._tabPage10 = New DevExpress.XtraTab.XtraTabPage()
-        Me._groupControl21 = New DevExpress.XtraEditors.GroupControl()
-        Me._groupControl22 = New DevExpress.XtraEditors.GroupControl()
-        Me._label50 = New System.Windows.Forms.Label()
-        Me._checkEdit11 = New DevExpress.XtraEditors.CheckEdit()
-        Me.OptionLookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._labelControl68 = New DevExpress.XtraEditors.LabelControl()
-        Me._groupControl23 = New DevExpress.XtraEditors.GroupControl()
-        Me._colorEdit19 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label51 = New System.Windows.Forms.Label()
-        Me._checkEdit12 = New DevExpress.XtraEditors.CheckEdit()
-        Me._colorEdit20 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label52 = New System.Windows.Forms.Label()
-        Me._textEdit72 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl69 = New DevExpress.XtraEditors.LabelControl()
-        Me._labelControl70 = New DevExpress.XtraEditors.LabelControl()
-        Me._simpleButton34 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit73 = New DevExpress.XtraEditors.TextEdit()
-        Me._simpleButton35 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit74 = New DevExpress.XtraEditors.TextEdit()
-        Me._label53 = New System.Windows.Forms.Label()
-        Me._labelControl71 = New DevExpress.XtraEditors.LabelControl()
-        Me._simpleButton36 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit75 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl72 = New DevExpress.XtraEditors.LabelControl()
-        Me._simpleButton37 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit76 = New DevExpress.XtraEditors.TextEdit()
-        Me._tabPage11 = New DevExpress.XtraTab.XtraTabPage()
-        Me._groupControl24 = New DevExpress.XtraEditors.GroupControl()
-        Me._checkEdit13 = New DevExpress.XtraEditors.CheckEdit()
-        Me._textEdit77 = New DevExpress.XtraEditors.TextEdit()
-        Me._simpleButton38 = New DevExpress.XtraEditors.SimpleButton()
-        Me._labelControl73 = New DevExpress.XtraEditors.LabelControl()
-        Me._simpleButton39 = New DevExpress.XtraEditors.SimpleButton()
-        Me._groupControl25 = New DevExpress.XtraEditors.GroupControl()
-        Me._label54 = New System.Windows.Forms.Label()
-        Me.OptionLookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._colorEdit21 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label55 = New System.Windows.Forms.Label()
-        Me._colorEdit22 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label56 = New System.Windows.Forms.Label()
-        Me._colorEdit23 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label57 = New System.Windows.Forms.Label()
-        Me._checkEdit14 = New DevExpress.XtraEditors.CheckEdit()
-        Me._spinEdit9 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label58 = New System.Windows.Forms.Label()
-        Me._textEdit78 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl74 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit79 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl75 = New DevExpress.XtraEditors.LabelControl()
-        Me._checkEdit15 = New DevExpress.XtraEditors.CheckEdit()
-        Me._checkEdit16 = New DevExpress.XtraEditors.CheckEdit()
-        Me._tabPage12 = New DevExpress.XtraTab.XtraTabPage()
-        Me._labelControl76 = New DevExpress.XtraEditors.LabelControl()
-        Me._checkEdit17 = New DevExpress.XtraEditors.CheckEdit()
-        Me._simpleButton40 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit80 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl77 = New DevExpress.XtraEditors.LabelControl()
-        Me._simpleButton41 = New DevExpress.XtraEditors.SimpleButton()
-        Me._groupControl26 = New DevExpress.XtraEditors.GroupControl()
-        Me._label59 = New System.Windows.Forms.Label()
-        Me.OptionLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._colorEdit24 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label60 = New System.Windows.Forms.Label()
-        Me._colorEdit25 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label61 = New System.Windows.Forms.Label()
-        Me.CE_BarkodTamamenYapistirIsareti = New DevExpress.XtraEditors.ColorEdit()
-        Me.ChEd_BarkodTamamenYapistirIsareti = New DevExpress.XtraEditors.CheckEdit()
-        Me.SE_BarkodTamamenYapistirIsareti = New DevExpress.XtraEditors.SpinEdit()
-        Me.TE_BarkodTamamenYapistirIsaretinden_Sonra = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl103 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit82 = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl102 = New DevExpress.XtraEditors.LabelControl()
-        Me.SimpleButton11 = New DevExpress.XtraEditors.SimpleButton()
-        Me.TE_BarkodTamamenYapisma = New DevExpress.XtraEditors.TextEdit()
-        Me.ChEd_BarkodTamamenYapisma = New DevExpress.XtraEditors.CheckEdit()
-        Me.XtraTabPage13 = New DevExpress.XtraTab.XtraTabPage()
-        Me.checkEdit20 = New DevExpress.XtraEditors.CheckEdit()
-        Me.TE_RastgelePart = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl139 = New DevExpress.XtraEditors.LabelControl()
-        Me.TE_TUMU_Part = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl132 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton43 = New DevExpress.XtraEditors.SimpleButton()
-        Me.PnlControl7 = New DevExpress.XtraEditors.GroupControl()
-        Me.L_Renk_Secildi = New System.Windows.Forms.Label()
-        Me.LookupEdit5 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.colorEdit27 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label66 = New System.Windows.Forms.Label()
-        Me.colorEdit28 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label67 = New System.Windows.Forms.Label()
-        Me.colorEdit29 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label68 = New System.Windows.Forms.Label()
-        Me.checkEdit21 = New DevExpress.XtraEditors.CheckEdit()
-        Me.spinEdit11 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label69 = New System.Windows.Forms.Label()
-        Me.textEdit86 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl82 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit87 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl83 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton44 = New DevExpress.XtraEditors.SimpleButton()
-        Me.TE_RenkListesi_RenkNoKodu = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl84 = New DevExpress.XtraEditors.LabelControl()
-        Me.groupControl28 = New DevExpress.XtraEditors.GroupControl()
-        Me.textEdit89 = New DevExpress.XtraEditors.TextEdit()
-        Me.TE_RenkListesi_ListedeGorunecekRenk = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl51 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl87 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton45 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit91 = New DevExpress.XtraEditors.TextEdit()
-        Me.textEdit92 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl88 = New DevExpress.XtraEditors.LabelControl()
-        Me.groupControl29 = New DevExpress.XtraEditors.GroupControl()
-        Me.textEdit93 = New DevExpress.XtraEditors.TextEdit()
-        Me.textEdit94 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl89 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl90 = New DevExpress.XtraEditors.LabelControl()
-        Me.label70 = New System.Windows.Forms.Label()
-        Me.OptionLookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.checkEdit22 = New DevExpress.XtraEditors.CheckEdit()
-        Me.groupControl30 = New DevExpress.XtraEditors.GroupControl()
-        Me.lookUpEdit24 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.labelControl91 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl92 = New DevExpress.XtraEditors.LabelControl()
-        Me.lookUpEdit25 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.simpleButton46 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit95 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl93 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton47 = New DevExpress.XtraEditors.SimpleButton()
-        Me.groupControl31 = New DevExpress.XtraEditors.GroupControl()
-        Me.label71 = New System.Windows.Forms.Label()
-        Me.lookUpEdit26 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.colorEdit30 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label72 = New System.Windows.Forms.Label()
-        Me.colorEdit31 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label73 = New System.Windows.Forms.Label()
-        Me.colorEdit32 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label74 = New System.Windows.Forms.Label()
-        Me.checkEdit23 = New DevExpress.XtraEditors.CheckEdit()
-        Me.spinEdit12 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label75 = New System.Windows.Forms.Label()
-        Me.textEdit96 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl94 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit97 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl95 = New DevExpress.XtraEditors.LabelControl()
-        Me.spinEdit13 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit14 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit15 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit16 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit17 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit18 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit19 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit20 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit21 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit22 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit23 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit24 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit25 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit26 = New DevExpress.XtraEditors.SpinEdit()
-        Me.labelControl96 = New DevExpress.XtraEditors.LabelControl()
-        Me.spinEdit27 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit28 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit29 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit30 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit31 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit32 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit33 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit34 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit35 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit36 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit37 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit38 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit39 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit40 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit41 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit42 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit43 = New DevExpress.XtraEditors.SpinEdit()
-        Me.checkEdit24 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit25 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit26 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit27 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit28 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit29 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit30 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit31 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit32 = New DevExpress.XtraEditors.CheckEdit()
-        Me.spinEdit44 = New DevExpress.XtraEditors.SpinEdit()
-        Me.labelControl97 = New DevExpress.XtraEditors.LabelControl()
-        Me.simpleButton48 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit98 = New DevExpress.XtraEditors.TextEdit()
-        Me.textEdit99 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl98 = New DevExpress.XtraEditors.LabelControl()
-        Me.textEdit100 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl99 = New DevExpress.XtraEditors.LabelControl()
-        Me.label76 = New System.Windows.Forms.Label()
-        Me.lookUpEdit51 = New DevExpress.XtraEditors.LookUpEdit()
-        Me.spinEdit45 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label77 = New System.Windows.Forms.Label()
-        Me.spinEdit46 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label78 = New System.Windows.Forms.Label()
-        Me.checkEdit33 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit34 = New DevExpress.XtraEditors.CheckEdit()
-        Me.groupControl32 = New DevExpress.XtraEditors.GroupControl()
-        Me.labelControl100 = New DevExpress.XtraEditors.LabelControl()
-        Me.labelControl101 = New DevExpress.XtraEditors.LabelControl()
-        Me.spinEdit47 = New DevExpress.XtraEditors.SpinEdit()
-        Me.spinEdit48 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label79 = New System.Windows.Forms.Label()
-        Me.textEdit101 = New DevExpress.XtraEditors.TextEdit()
-        Me.checkEdit35 = New DevExpress.XtraEditors.CheckEdit()
-        Me.checkEdit36 = New DevExpress.XtraEditors.CheckEdit()
-        Me.spinEdit49 = New DevExpress.XtraEditors.SpinEdit()
-        Me.simpleButton49 = New DevExpress.XtraEditors.SimpleButton()
-        Me.textEdit102 = New DevExpress.XtraEditors.TextEdit()
-        Me.spinEdit50 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label80 = New System.Windows.Forms.Label()
-        Me.groupControl33 = New DevExpress.XtraEditors.GroupControl()
-        Me.textEdit103 = New DevExpress.XtraEditors.TextEdit()
-        Me.textEdit104 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl104 = New DevExpress.XtraEditors.LabelControl()
-        Me.colorEdit33 = New DevExpress.XtraEditors.ColorEdit()
-        Me.label81 = New System.Windows.Forms.Label()
-        Me.checkEdit37 = New DevExpress.XtraEditors.CheckEdit()
-        Me.spinEdit51 = New DevExpress.XtraEditors.SpinEdit()
-        Me.label82 = New System.Windows.Forms.Label()
-        Me.textEdit105 = New DevExpress.XtraEditors.TextEdit()
-        Me.labelControl105 = New DevExpress.XtraEditors.LabelControl()
-        Me.groupControl34 = New DevExpress.XtraEditors.GroupControl()
         Me.TitleTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.SubtitleTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.TitleLabel3 = New DevExpress.XtraEditors.LabelControl()
-        Me.SubtitleLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.FirstActionButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.PrimaryGroup = New DevExpress.XtraEditors.GroupControl()
         Me.PrimaryColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.PrimaryColorLabel = New System.Windows.Forms.Label()
-        Me.SecondaryColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.SecondaryColorLabel = New System.Windows.Forms.Label()
         Me.AccentColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.AccentColorLabel = New System.Windows.Forms.Label()
         Me.EnableCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me.WidthSpinner = New DevExpress.XtraEditors.SpinEdit()
-        Me.WidthLabel = New System.Windows.Forms.Label()
-        Me.NameInputTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.NameLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.PathLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.BrowseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.SecondaryGroup = New DevExpress.XtraEditors.GroupControl()
         Me.HeaderColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.HeaderColorLabel = New System.Windows.Forms.Label()
         Me.FooterColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.FooterColorLabel = New System.Windows.Forms.Label()
         Me.BorderColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.BorderColorLabel = New System.Windows.Forms.Label()
         Me.ShowBorderCheckBox = New DevExpress.XtraEditors.CheckEdit()
-        Me.BorderWidthSpinner = New DevExpress.XtraEditors.SpinEdit()
-        Me.BorderWidthLabel = New System.Windows.Forms.Label()
         Me.UrlTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.UrlLabel = New DevExpress.XtraEditors.LabelControl()
         Me.PortTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.PortLabel = New DevExpress.XtraEditors.LabelControl()
         Me.UseSslCheckBox = New DevExpress.XtraEditors.CheckEdit()
-        Me.UseSslLabel = New System.Windows.Forms.Label()
-        Me.SaveButton = New DevExpress.XtraEditors.SimpleButton()
         Me.TimeoutTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ResetButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.AdvancedGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ShadowColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.ShadowColorLabel = New System.Windows.Forms.Label()
         Me.GlowColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.GlowColorLabel = New System.Windows.Forms.Label()
         Me.OutlineColorPicker = New DevExpress.XtraEditors.ColorEdit()
-        Me.OutlineColorLabel = New System.Windows.Forms.Label()
         Me.ShowShadowCheckBox = New DevExpress.XtraEditors.CheckEdit()
         Me.ShadowOffsetSpinner = New DevExpress.XtraEditors.SpinEdit()
-        Me.ShadowOffsetLabel = New System.Windows.Forms.Label()
         Me.LabelTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelTextLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ValueTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ValueLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TooltipTextBox = New DevExpress.XtraEditors.TextEdit()
         Me.HintTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.HintLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.TooltipLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.CaptionTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.CaptionLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.DescriptionTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.CaptionTextLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ExtrasGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ThemeComboBox = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.ThemeLabel2 = New DevExpress.XtraEditors.LabelControl()
-        Me.ApplyButton = New DevExpress.XtraEditors.SimpleButton()
         Me.MaxLengthTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.MaxLengthLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.FooterGroup = New DevExpress.XtraEditors.GroupControl()
         Me.LocaleTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.LocaleLabel = New DevExpress.XtraEditors.LabelControl()
         Me.MinValueTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.MinValueLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ConfirmGroup = New DevExpress.XtraEditors.GroupControl()
-        Me.ConfirmLabel = New System.Windows.Forms.Label()
         Me.RetryCountSpinner = New DevExpress.XtraEditors.SpinEdit()
         Me.RetryDelayTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.RetryDelayLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.ProxyTextBox = New DevExpress.XtraEditors.TextEdit()
-        Me.ProxyLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.CloseButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.HelpButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.MainTabPage = New DevExpress.XtraTab.XtraTabPage()
-        Me._textEdit1 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl1 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit2 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl2 = New DevExpress.XtraEditors.LabelControl()
-        Me._tabControl = New DevExpress.XtraTab.XtraTabControl()
-        Me._tabPage1 = New DevExpress.XtraTab.XtraTabPage()
-        Me._barManager = New DevExpress.XtraBars.BarManager()
-        Me._bar1 = New DevExpress.XtraBars.Bar()
-        Me._bar2 = New DevExpress.XtraBars.Bar()
-        Me._barButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
-        Me._barButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
-        Me._barDockTop = New DevExpress.XtraBars.BarDockControl()
-        Me._barDockBottom = New DevExpress.XtraBars.BarDockControl()
-        Me._barDockLeft = New DevExpress.XtraBars.BarDockControl()
-        Me._barDockRight = New DevExpress.XtraBars.BarDockControl()
-        Me._groupControl1 = New DevExpress.XtraEditors.GroupControl()
-        Me._tabPage2 = New DevExpress.XtraTab.XtraTabPage()
-        Me._gridControl1 = New DevExpress.XtraGrid.GridControl()
-        Me._gridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me._spinEdit1 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label1 = New System.Windows.Forms.Label()
-        Me._checkEdit1 = New DevExpress.XtraEditors.CheckEdit()
-        Me._tabPage3 = New DevExpress.XtraTab.XtraTabPage()
-        Me._gridControl2 = New DevExpress.XtraGrid.GridControl()
-        Me._gridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me._groupControl2 = New DevExpress.XtraEditors.GroupControl()
-        Me._spinEdit2 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label2 = New System.Windows.Forms.Label()
-        Me._textEdit3 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl3 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit4 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl4 = New DevExpress.XtraEditors.LabelControl()
-        Me._tabPage4 = New DevExpress.XtraTab.XtraTabPage()
-        Me._lookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._labelControl5 = New DevExpress.XtraEditors.LabelControl()
-        Me._labelControl6 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._labelControl7 = New DevExpress.XtraEditors.LabelControl()
-        Me._searchLookUpEdit1 = New DevExpress.XtraEditors.SearchLookUpEdit()
-        Me._gridView3 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me._labelControl8 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._labelControl9 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit5 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl10 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit6 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl11 = New DevExpress.XtraEditors.LabelControl()
-        Me._lookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._tabPage5 = New DevExpress.XtraTab.XtraTabPage()
-        Me._groupControl3 = New DevExpress.XtraEditors.GroupControl()
-        Me._textEdit7 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl12 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit8 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl13 = New DevExpress.XtraEditors.LabelControl()
-        Me._groupControl4 = New DevExpress.XtraEditors.GroupControl()
-        Me._textEdit9 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl14 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit10 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl15 = New DevExpress.XtraEditors.LabelControl()
-        Me._groupControl5 = New DevExpress.XtraEditors.GroupControl()
-        Me._groupControl6 = New DevExpress.XtraEditors.GroupControl()
-        Me._groupControl7 = New DevExpress.XtraEditors.GroupControl()
-        Me._groupControl8 = New DevExpress.XtraEditors.GroupControl()
-        Me._groupControl9 = New DevExpress.XtraEditors.GroupControl()
-        Me._tabPage6 = New DevExpress.XtraTab.XtraTabPage()
-        Me._groupControl10 = New DevExpress.XtraEditors.GroupControl()
-        Me._spinEdit3 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label3 = New System.Windows.Forms.Label()
-        Me._spinEdit4 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label4 = New System.Windows.Forms.Label()
-        Me._checkEdit2 = New DevExpress.XtraEditors.CheckEdit()
-        Me._textEdit11 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl16 = New DevExpress.XtraEditors.LabelControl()
-        Me._label5 = New System.Windows.Forms.Label()
-        Me._label6 = New System.Windows.Forms.Label()
-        Me._lookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._label7 = New System.Windows.Forms.Label()
+        Me._lookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lookUpEdit8 = New DevExpress.XtraEditors.LookUpEdit()
+        Me._textEdit12 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit13 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit14 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit15 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit16 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit17 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit18 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit19 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit20 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit21 = New DevExpress.XtraEditors.TextEdit()
+        Me._checkEdit4 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit5 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit6 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit7 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit8 = New DevExpress.XtraEditors.CheckEdit()
+        Me._lookUpEdit9 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionTextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTwentyFirstTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit2 = New DevExpress.XtraEditors.TextEdit()
         Me._lookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lookUpEdit1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lookUpEdit2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit78 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit80 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit82 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSecondCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit12 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetTextEdit6 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit12 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit8 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.lookUpEdit51 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFirstLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me._lookUpEdit4 = New DevExpress.XtraEditors.LookUpEdit()
+        Me._colorEdit52 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit1 = New DevExpress.XtraEditors.ColorEdit()
+        Me._colorEdit54 = New DevExpress.XtraEditors.ColorEdit()
+        Me._checkEdit44 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetTextEdit18 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTextEdit16 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSpinEdit142 = New DevExpress.XtraEditors.SpinEdit()
+        Me._colorEdit58 = New DevExpress.XtraEditors.ColorEdit()
+        Me._colorEdit62 = New DevExpress.XtraEditors.ColorEdit()
+        Me._colorEdit60 = New DevExpress.XtraEditors.ColorEdit()
+        Me._checkEdit45 = New DevExpress.XtraEditors.CheckEdit()
+        Me._textEdit25 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit5 = New DevExpress.XtraEditors.TextEdit()
+        Me._spinEdit21 = New DevExpress.XtraEditors.SpinEdit()
+        Me._colorEdit46 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit2 = New DevExpress.XtraEditors.ColorEdit()
+        Me._colorEdit48 = New DevExpress.XtraEditors.ColorEdit()
+        Me._checkEdit43 = New DevExpress.XtraEditors.CheckEdit()
+        Me._textEdit33 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit6 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSpinEdit292 = New DevExpress.XtraEditors.SpinEdit()
+        Me._colorEdit41 = New DevExpress.XtraEditors.ColorEdit()
+        Me._colorEdit36 = New DevExpress.XtraEditors.ColorEdit()
+        Me._colorEdit38 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetCheckEdit402 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetFirstTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit7 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetColorEdit65 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetColorEdit69 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit3 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetCheckEdit64 = New DevExpress.XtraEditors.CheckEdit()
+        Me._textEdit76 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit74 = New DevExpress.XtraEditors.TextEdit()
+        Me._spinEdit81 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetColorEdit78 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetCheckEdit80 = New DevExpress.XtraEditors.CheckEdit()
+        Me.OptionTextEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit10 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionSpinEdit1 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionColorEdit4 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit5 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit6 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionTextEdit11 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFifthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFourthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetThirdTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetSecondTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTwelfthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetEleventhTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit12 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit13 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetEighthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit14 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit15 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit16 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit17 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit18 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFourteenthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetThirteenthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit19 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit20 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit21 = New DevExpress.XtraEditors.TextEdit()
+        Me._checkEdit41 = New DevExpress.XtraEditors.CheckEdit()
+        Me.OptionTextEdit22 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit23 = New DevExpress.XtraEditors.TextEdit()
+        Me._spinEdit14 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit13 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit12 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit3 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit9 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit8 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit7 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit6 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit5 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit4 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit3 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit4 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin11 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin10 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit16 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin9 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin8 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin7 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin6 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit5 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin4 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin3 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit32 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit31 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit30 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit29 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit28 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit27 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit26 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit25 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit24 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit6 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit22 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit7 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit20 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit19 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit8 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit17 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit9 = New DevExpress.XtraEditors.SpinEdit()
+        Me._spinEdit67 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetNineteenthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetEighteenthTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFirstSpinEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetFirstColorEdit = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit7 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetSecondColorEdit = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetFirstCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetSecondLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetThirdLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFifthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetFourthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetSixthLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LookUpGetter30 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetTwentySecondTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit8 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter34 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetTwentyThirdTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter26 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter22 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter18 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter14 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter10 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter6 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter2 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter104 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText13 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText12 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit10 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText10 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText9 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText8 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText7 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText6 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit3 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter98 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter92 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter86 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter80 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter74 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter68 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter62 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter56 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter50 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter44 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter116 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter110 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit45 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter122 = New DevExpress.XtraEditors.TextEdit()
+        Me.TextBoxGetter128 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit7 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit9 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText11 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit70 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionLookUpEdit5 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionTextEdit24 = New DevExpress.XtraEditors.TextEdit()
+        Me._checkEdit1 = New DevExpress.XtraEditors.CheckEdit()
+        Me.Text17 = New DevExpress.XtraEditors.TextEdit()
+        Me._checkEdit2 = New DevExpress.XtraEditors.CheckEdit()
+        Me.OptionColorEdit8 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit9 = New DevExpress.XtraEditors.ColorEdit()
+        Me._textEdit5 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit6 = New DevExpress.XtraEditors.TextEdit()
         Me._checkEdit3 = New DevExpress.XtraEditors.CheckEdit()
-        Me._label34 = New System.Windows.Forms.Label()
+        Me.GetCheckEdit57 = New DevExpress.XtraEditors.CheckEdit()
+        Me._lookUpEdit3 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetCheckEdit56 = New DevExpress.XtraEditors.CheckEdit()
+        Me.OptionTextEdit25 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit26 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit48 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit46 = New DevExpress.XtraEditors.TextEdit()
+        Me._spinEdit54 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit10 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionTextEdit27 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit28 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionSpinEdit11 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionColorEdit10 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit11 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit12 = New DevExpress.XtraEditors.ColorEdit()
+        Me._checkEdit9 = New DevExpress.XtraEditors.CheckEdit()
+        Me._textEdit11 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit29 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit30 = New DevExpress.XtraEditors.TextEdit()
+        Me._checkEdit10 = New DevExpress.XtraEditors.CheckEdit()
+        Me.OptionTextEdit31 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit32 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionSpinEdit12 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionColorEdit13 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit14 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit15 = New DevExpress.XtraEditors.ColorEdit()
+        Me._checkEdit11 = New DevExpress.XtraEditors.CheckEdit()
+        Me._lookUpEdit6 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.OptionTextEdit33 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit34 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionSpinEdit13 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionColorEdit16 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit17 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit18 = New DevExpress.XtraEditors.ColorEdit()
+        Me._checkEdit13 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetCheckEdit66 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit14 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit35 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit33 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit34 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit40 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit39 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit38 = New DevExpress.XtraEditors.CheckEdit()
+        Me._checkEdit37 = New DevExpress.XtraEditors.CheckEdit()
+        Me._spinEdit61 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit14 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin12 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetSpin13 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetCheckEdit65 = New DevExpress.XtraEditors.CheckEdit()
+        Me._spinEdit71 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionTextEdit35 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionTextEdit36 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionColorEdit19 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionSpinEdit15 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Color18 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color17 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color16 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color15 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color3 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color14 = New DevExpress.XtraEditors.ColorEdit()
+        Me.OptionColorEdit20 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color12 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color11 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color10 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color2 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color9 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color8 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color7 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color6 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color5 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color1 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Color4 = New DevExpress.XtraEditors.ColorEdit()
+        Me.Spin6 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionSpinEdit16 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Spin4 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Spin3 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Spin1 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Spin2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionTextEdit37 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text9 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text8 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text15 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text14 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text13 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text12 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text10 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText16 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText15 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText14 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text6 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text5 = New DevExpress.XtraEditors.TextEdit()
+        Me._textEdit22 = New DevExpress.XtraEditors.TextEdit()
         Me._textEdit23 = New DevExpress.XtraEditors.TextEdit()
         Me._textEdit24 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl32 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit25 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl33 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit26 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl34 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit27 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit28 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit29 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl37 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit30 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl38 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit31 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl39 = New DevExpress.XtraEditors.LabelControl()
-        Me._labelControl40 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit33 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl41 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit34 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl42 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit35 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit36 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit37 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl45 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit38 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl46 = New DevExpress.XtraEditors.LabelControl()
-        Me._groupControl17 = New DevExpress.XtraEditors.GroupControl()
-        Me._label36 = New System.Windows.Forms.Label()
-        Me._label37 = New System.Windows.Forms.Label()
-        Me._checkEdit9 = New DevExpress.XtraEditors.CheckEdit()
-        Me._spinEdit8 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label39 = New System.Windows.Forms.Label()
-        Me._textEdit39 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl47 = New DevExpress.XtraEditors.LabelControl()
-        Me._labelControl48 = New DevExpress.XtraEditors.LabelControl()
-        Me._simpleButton6 = New DevExpress.XtraEditors.SimpleButton()
-        Me._checkEdit10 = New DevExpress.XtraEditors.CheckEdit()
-        Me._textEdit41 = New DevExpress.XtraEditors.TextEdit()
-        Me._groupControl18 = New DevExpress.XtraEditors.GroupControl()
-        Me._lookUpEdit13 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._label41 = New System.Windows.Forms.Label()
-        Me._lookUpEdit14 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._label42 = New System.Windows.Forms.Label()
-        Me._lookUpEdit15 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._label43 = New System.Windows.Forms.Label()
-        Me._lookUpEdit16 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._label44 = New System.Windows.Forms.Label()
-        Me._lookUpEdit17 = New DevExpress.XtraEditors.LookUpEdit()
-        Me._textEdit43 = New DevExpress.XtraEditors.TextEdit()
-        Me._simpleButton8 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit44 = New DevExpress.XtraEditors.TextEdit()
-        Me._label62 = New System.Windows.Forms.Label()
-        Me._label63 = New System.Windows.Forms.Label()
-        Me._label64 = New System.Windows.Forms.Label()
-        Me._labelControl85 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit106 = New DevExpress.XtraEditors.TextEdit()
-        Me._simpleButton50 = New DevExpress.XtraEditors.SimpleButton()
-        Me._groupControl36 = New DevExpress.XtraEditors.GroupControl()
-        Me._colorEdit37 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label87 = New System.Windows.Forms.Label()
-        Me._colorEdit38 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label88 = New System.Windows.Forms.Label()
-        Me._colorEdit39 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label89 = New System.Windows.Forms.Label()
-        Me._spinEdit53 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label90 = New System.Windows.Forms.Label()
-        Me._textEdit110 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl110 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit111 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl111 = New DevExpress.XtraEditors.LabelControl()
-        Me._checkEdit40 = New DevExpress.XtraEditors.CheckEdit()
-        Me._label91 = New System.Windows.Forms.Label()
-        Me._simpleButton52 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit112 = New DevExpress.XtraEditors.TextEdit()
-        Me._simpleButton53 = New DevExpress.XtraEditors.SimpleButton()
-        Me._groupControl37 = New DevExpress.XtraEditors.GroupControl()
-        Me._colorEdit40 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label92 = New System.Windows.Forms.Label()
-        Me._colorEdit41 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label93 = New System.Windows.Forms.Label()
-        Me._colorEdit42 = New DevExpress.XtraEditors.ColorEdit()
-        Me._label94 = New System.Windows.Forms.Label()
-        Me._checkEdit41 = New DevExpress.XtraEditors.CheckEdit()
-        Me._spinEdit54 = New DevExpress.XtraEditors.SpinEdit()
-        Me._label95 = New System.Windows.Forms.Label()
-        Me._textEdit113 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl112 = New DevExpress.XtraEditors.LabelControl()
-        Me._textEdit114 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit115 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit116 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit117 = New DevExpress.XtraEditors.TextEdit()
-        Me._textEdit118 = New DevExpress.XtraEditors.TextEdit()
-        Me._groupControl38 = New DevExpress.XtraEditors.GroupControl()
-        Me._comboBoxEdit1 = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me._simpleButton54 = New DevExpress.XtraEditors.SimpleButton()
-        Me._textEdit119 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl119 = New DevExpress.XtraEditors.LabelControl()
-        Me._groupControl39 = New DevExpress.XtraEditors.GroupControl()
-        Me._spinEdit55 = New DevExpress.XtraEditors.SpinEdit()
-        Me._textEdit122 = New DevExpress.XtraEditors.TextEdit()
-        Me._labelControl140 = New DevExpress.XtraEditors.LabelControl()
-        Me._labelControl143 = New DevExpress.XtraEditors.LabelControl()
-        Me._groupControl48 = New DevExpress.XtraEditors.GroupControl()
-        Me.SuspendLayout()
-        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.MainBar, Me.SecondaryBar, Me._bar1, Me._bar2})
-        Me.BarManager1.DockControls.Add(Me.TopDock)
-        Me.BarManager1.DockControls.Add(Me.BottomDock)
-        Me.BarManager1.DockControls.Add(Me.LeftDock)
-        Me.BarManager1.DockControls.Add(Me.RightDock)
-        Me.BarManager1.DockControls.Add(Me._barDockTop)
-        Me.BarManager1.DockControls.Add(Me._barDockBottom)
-        Me.BarManager1.DockControls.Add(Me._barDockLeft)
-        Me.BarManager1.DockControls.Add(Me._barDockRight)
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButtonItem, Me.CancelButtonItem, Me.SaveButtonItem2, Me.barButtonItem3, Me._barButtonItem32, Me._barButtonItem4, Me.barSubItem1, Me.barButtonItem5, Me._barButtonItem52, Me._barButtonItem1, Me._barButtonItem2})
-        Me.BarManager1.Form = Me
-        Me.MainBar.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SaveButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.CancelButtonItem), New DevExpress.XtraBars.LinkPersistInfo(Me.SaveButtonItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.barButtonItem3), New DevExpress.XtraBars.LinkPersistInfo(Me._barButtonItem32), New DevExpress.XtraBars.LinkPersistInfo(Me._barButtonItem4), _
-            New DevExpress.XtraBars.LinkPersistInfo(Me.barSubItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.barButtonItem5), New DevExpress.XtraBars.LinkPersistInfo(Me._barButtonItem52), New DevExpress.XtraBars.LinkPersistInfo(Me._barButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me._barButtonItem2)})
-        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
-        Me.TopDock.Manager = Me.BarManager1
-        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.BottomDock.Manager = Me.BarManager1
-        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
-        Me.LeftDock.Manager = Me.BarManager1
-        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
-        Me.RightDock.Manager = Me.BarManager1
-        Me._barDockTop.Dock = System.Windows.Forms.DockStyle.Top
-        Me._barDockTop.Manager = Me.BarManager1
-        Me._barDockBottom.Dock = System.Windows.Forms.DockStyle.Top
-        Me._barDockBottom.Manager = Me.BarManager1
-        Me._barDockLeft.Dock = System.Windows.Forms.DockStyle.Top
-        Me._barDockLeft.Manager = Me.BarManager1
-        Me._barDockRight.Dock = System.Windows.Forms.DockStyle.Top
-        Me._barDockRight.Manager = Me.BarManager1
-        Me.MainTabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.tabPage14, Me.tabPage15, Me.GeneralTabPage, Me.DetailsTabPage, Me.HistoryTabPage, Me.AdvancedTabPage, _
-            Me.ReportTabPage, Me.BackupTabPage, Me.FooterTabPage, Me.tabPage7, Me.tabPage8, Me.tabPage9, _
-            Me._tabPage10, Me._tabPage11, Me._tabPage12, Me.XtraTabPage13, Me.MainTabPage})
-        Me._tabControl.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me._tabPage1, Me._tabPage2, Me._tabPage3, Me._tabPage4, Me._tabPage5, Me._tabPage6})
-        Me.ItemsGrid.MainView = Me.ItemsGridView
-        Me.ItemsGridView.GridControl = Me.ItemsGrid
-        Me.HistoryGrid.MainView = Me.HistoryGridView
-        Me.HistoryGridView.GridControl = Me.HistoryGrid
-        Me.HistoryGrid.MainView = Me.ServerGridView
-        Me.ServerGridView.GridControl = Me.HistoryGrid
-        Me._gridControl1.MainView = Me._gridView1
-        Me._gridView1.GridControl = Me._gridControl1
-        Me._gridControl2.MainView = Me._gridView2
-        Me._gridView2.GridControl = Me._gridControl2
-        Me._gridControl2.MainView = Me._gridView3
-        Me._gridView3.GridControl = Me._gridControl2
-        Me.groupControl41.Name = "groupControl41"
-        Me.label97.Name = "label97"
-        Me.spinEdit56.Name = "spinEdit56"
-        Me.textEdit124.Name = "textEdit124"
-        Me.colorEdit43.Name = "colorEdit43"
-        Me.colorEdit44.Name = "colorEdit44"
-        Me.textEdit125.Name = "textEdit125"
-        Me.colorEdit45.Name = "colorEdit45"
-        Me.label98.Name = "label98"
-        Me.textEdit126.Name = "textEdit126"
-        Me.spinEdit57.Name = "spinEdit57"
-        Me.spinEdit58.Name = "spinEdit58"
-        Me.textEdit127.Name = "textEdit127"
-        Me.spinEdit59.Name = "spinEdit59"
-        Me.spinEdit60.Name = "spinEdit60"
-        Me.textEdit128.Name = "textEdit128"
-        Me.spinEdit61.Name = "spinEdit61"
-        Me.label99.Name = "label99"
-        Me.textEdit129.Name = "textEdit129"
-        Me.colorEdit46.Name = "colorEdit46"
-        Me.colorEdit47.Name = "colorEdit47"
-        Me.colorEdit48.Name = "colorEdit48"
-        Me.colorEdit49.Name = "colorEdit49"
-        Me.colorEdit50.Name = "colorEdit50"
-        Me.label100.Name = "label100"
-        Me.colorEdit51.Name = "colorEdit51"
-        Me.colorEdit52.Name = "colorEdit52"
-        Me.colorEdit53.Name = "colorEdit53"
-        Me.colorEdit54.Name = "colorEdit54"
-        Me.colorEdit55.Name = "colorEdit55"
-        Me.label101.Name = "label101"
-        Me.label102.Name = "label102"
-        Me.colorEdit56.Name = "colorEdit56"
-        Me.label103.Name = "label103"
-        Me.colorEdit57.Name = "colorEdit57"
-        Me.label104.Name = "label104"
-        Me.colorEdit58.Name = "colorEdit58"
-        Me.label105.Name = "label105"
-        Me.colorEdit59.Name = "colorEdit59"
-        Me.label106.Name = "label106"
-        Me.colorEdit60.Name = "colorEdit60"
-        Me.label107.Name = "label107"
-        Me.groupControl42.Name = "groupControl42"
-        Me.label108.Name = "label108"
-        Me.textEdit130.Name = "textEdit130"
-        Me.label109.Name = "label109"
-        Me.textEdit131.Name = "textEdit131"
-        Me.label110.Name = "label110"
-        Me.textEdit132.Name = "textEdit132"
-        Me.groupControl43.Name = "groupControl43"
-        Me.label111.Name = "label111"
-        Me.textEdit133.Name = "textEdit133"
-        Me.label112.Name = "label112"
-        Me.textEdit134.Name = "textEdit134"
-        Me.label113.Name = "label113"
-        Me.textEdit135.Name = "textEdit135"
-        Me.label114.Name = "label114"
-        Me.textEdit136.Name = "textEdit136"
-        Me.label115.Name = "label115"
-        Me.textEdit137.Name = "textEdit137"
-        Me.label116.Name = "label116"
-        Me.textEdit138.Name = "textEdit138"
-        Me.groupControl44.Name = "groupControl44"
-        Me.spinEdit62.Name = "spinEdit62"
-        Me.simpleButton57.Name = "simpleButton57"
-        Me.textEdit139.Name = "textEdit139"
-        Me.Combo1.Name = "comboBoxEdit2"
-        Me.checkEdit42.Name = "checkEdit42"
-        Me.label117.Name = "label117"
-        Me.label118.Name = "label118"
-        Me.spinEdit63.Name = "spinEdit63"
-        Me.checkEdit43.Name = "checkEdit43"
-        Me.checkEdit44.Name = "checkEdit44"
-        Me.checkEdit45.Name = "checkEdit45"
-        Me.Lookup2.Name = "lookUpEdit28"
-        Me.label119.Name = "label119"
-        Me.GetLookUpEdit51.Name = "lookUpEdit29"
-        Me.labelControl128.Name = "labelControl128"
-        Me.labelControl129.Name = "labelControl129"
-        Me.label120.Name = "label120"
-        Me.spinEdit64.Name = "spinEdit64"
-        Me.textEdit140.Name = "textEdit140"
-        Me.simpleButton58.Name = "simpleButton58"
-        Me.groupControl45.Name = "groupControl45"
-        Me.label121.Name = "label121"
-        Me.GetLookUpEdit3.Name = "lookUpEdit30"
-        Me.colorEdit61.Name = "colorEdit61"
-        Me.label122.Name = "label122"
-        Me.checkEdit46.Name = "checkEdit46"
-        Me.colorEdit62.Name = "colorEdit62"
-        Me.label123.Name = "label123"
-        Me.colorEdit63.Name = "colorEdit63"
-        Me.label124.Name = "label124"
-        Me.spinEdit65.Name = "spinEdit65"
-        Me.label125.Name = "label125"
-        Me.textEdit141.Name = "textEdit141"
-        Me.labelControl130.Name = "labelControl130"
-        Me.textEdit142.Name = "textEdit142"
-        Me.labelControl131.Name = "labelControl131"
-        Me.simpleButton59.Name = "simpleButton59"
-        Me.textEdit143.Name = "textEdit143"
-        Me.spinEdit66.Name = "spinEdit66"
-        Me.labelControl133.Name = "labelControl133"
-        Me.simpleButton60.Name = "simpleButton60"
-        Me.textEdit144.Name = "textEdit144"
-        Me.groupControl46.Name = "groupControl46"
-        Me.spinEdit67.Name = "spinEdit67"
-        Me.label126.Name = "label126"
-        Me.simpleButton61.Name = "simpleButton61"
-        Me.textEdit145.Name = "textEdit145"
-        Me.spinEdit68.Name = "spinEdit68"
-        Me.label127.Name = "label127"
-        Me.simpleButton62.Name = "simpleButton62"
-        Me.textEdit146.Name = "textEdit146"
-        Me.spinEdit69.Name = "spinEdit69"
-        Me.label128.Name = "label128"
-        Me.simpleButton63.Name = "simpleButton63"
-        Me.textEdit147.Name = "textEdit147"
-        Me.spinEdit70.Name = "spinEdit70"
-        Me.label129.Name = "label129"
-        Me.simpleButton64.Name = "simpleButton64"
-        Me.textEdit148.Name = "textEdit148"
-        Me.spinEdit71.Name = "spinEdit71"
-        Me.label130.Name = "label130"
-        Me.simpleButton65.Name = "simpleButton65"
-        Me.textEdit149.Name = "textEdit149"
-        Me.spinEdit72.Name = "spinEdit72"
-        Me.label131.Name = "label131"
-        Me.simpleButton66.Name = "simpleButton66"
-        Me.textEdit150.Name = "textEdit150"
-        Me.spinEdit73.Name = "spinEdit73"
-        Me.label132.Name = "label132"
-        Me.simpleButton67.Name = "simpleButton67"
-        Me.textEdit151.Name = "textEdit151"
-        Me.spinEdit74.Name = "spinEdit74"
-        Me.spinEdit75.Name = "spinEdit75"
-        Me.label133.Name = "label133"
-        Me.simpleButton68.Name = "simpleButton68"
-        Me.textEdit152.Name = "textEdit152"
-        Me.label134.Name = "label134"
-        Me.simpleButton69.Name = "simpleButton69"
-        Me.textEdit153.Name = "textEdit153"
-        Me.label135.Name = "label135"
-        Me.textEdit154.Name = "textEdit154"
-        Me.label136.Name = "label136"
-        Me.textEdit155.Name = "textEdit155"
-        Me.label137.Name = "label137"
-        Me.textEdit156.Name = "textEdit156"
-        Me.spinEdit76.Name = "spinEdit76"
-        Me.spinEdit77.Name = "spinEdit77"
-        Me.labelControl134.Name = "labelControl134"
-        Me.labelControl135.Name = "labelControl135"
-        Me.labelControl136.Name = "labelControl136"
-        Me.textEdit157.Name = "textEdit157"
-        Me.groupControl47.Name = "groupControl47"
-        Me.GetFirstLookUpEdit.Name = "lookUpEdit31"
-        Me.labelControl137.Name = "labelControl137"
-        Me.GetLookUpEdit78.Name = "lookUpEdit32"
-        Me.NameTextBox.Name = "NameTextBox"
-        Me.NameLabel2.Name = "NameLabel2"
-        Me.TitleTextBox2.Name = "TitleTextBox2"
-        Me.TitleLabel.Name = "TitleLabel"
-        Me.DetailsGroup.Name = "DetailsGroup"
-        Me.CountSpinEdit.Name = "CountSpinEdit"
-        Me.CountCaptionLabel.Name = "CountCaptionLabel"
-        Me.EnabledCheckEdit.Name = "EnabledCheckEdit"
-        Me.HistoryGroup.Name = "HistoryGroup"
-        Me.LimitSpinEdit.Name = "LimitSpinEdit"
-        Me.LimitCaptionLabel.Name = "LimitCaptionLabel"
-        Me.PathTextBox.Name = "PathTextBox"
-        Me.PathLabel2.Name = "PathLabel2"
-        Me.UserTextBox.Name = "UserTextBox"
-        Me.UserLabel.Name = "UserLabel"
-        Me.ThemeLookUp.Name = "ThemeLookUp"
-        Me.ThemeLabel.Name = "ThemeLabel"
-        Me.LanguageLabel.Name = "LanguageLabel"
-        Me.GetSecondLookUpEdit.Name = "LanguageLookUp"
-        Me.RegionLabel.Name = "RegionLabel"
-        Me.ServerSearchLookUp.Name = "ServerSearchLookUp"
-        Me.ServerLabel.Name = "ServerLabel"
-        Me.ProfileLookUp.Name = "ProfileLookUp"
-        Me.ProfileLabel.Name = "ProfileLabel"
-        Me.SearchTextBox.Name = "SearchTextBox"
-        Me.SearchLabel.Name = "SearchLabel"
-        Me.FilterTextBox.Name = "FilterTextBox"
-        Me.FilterLabel.Name = "FilterLabel"
-        Me.SortLookUp.Name = "SortLookUp"
-        Me.ReportGroup.Name = "ReportGroup"
-        Me.ReportTextBox.Name = "ReportTextBox"
-        Me.ReportLabel.Name = "ReportLabel"
-        Me.ExportTextBox.Name = "ExportTextBox"
-        Me.ExportLabel.Name = "ExportLabel"
-        Me.ExportGroup.Name = "ExportGroup"
-        Me.ImportTextBox.Name = "ImportTextBox"
-        Me.ImportLabel.Name = "ImportLabel"
-        Me.NoteTextBox.Name = "NoteTextBox"
-        Me.NoteLabel.Name = "NoteLabel"
-        Me.NotesGroup.Name = "NotesGroup"
-        Me.DisplayGroup.Name = "DisplayGroup"
-        Me.NetworkGroup.Name = "NetworkGroup"
-        Me.SecurityGroup.Name = "SecurityGroup"
-        Me.AccessGroup.Name = "AccessGroup"
-        Me.ColorGroup.Name = "ColorGroup"
-        Me.TimeoutSpinEdit.Name = "TimeoutSpinEdit"
-        Me.TimeoutCaptionLabel.Name = "TimeoutCaptionLabel"
-        Me.RetrySpinEdit.Name = "RetrySpinEdit"
-        Me.RetryCaptionLabel.Name = "RetryCaptionLabel"
-        Me.VisibleCheckEdit.Name = "VisibleCheckEdit"
-        Me.ColorTextBox.Name = "ColorTextBox"
-        Me.ColorLabel.Name = "ColorLabel"
-        Me.FontLookUp.Name = "FontLookUp"
-        Me.FontCaptionLabel.Name = "FontCaptionLabel"
-        Me.SizeCaptionLabel.Name = "SizeCaptionLabel"
-        Me.SizeLookUp.Name = "SizeLookUp"
-        Me.StyleCaptionLabel.Name = "StyleCaptionLabel"
-        Me.StyleLookUp.Name = "StyleLookUp"
-        Me.ShowHintCheckEdit.Name = "ShowHintCheckEdit"
-        Me.GetThirdLookUpEdit.Name = "CategoryLookUp"
-        Me.RegionLookUp.Name = "RegionLookUp"
-        Me.TitleLabel2.Name = "TitleLabel2"
-        Me.NameTextEdit.Name = "NameTextEdit"
-        Me.ActiveCheckEdit.Name = "ActiveCheckEdit"
-        Me.CodeCaptionLabel.Name = "CodeCaptionLabel"
-        Me.BrowseButton2.Name = "BrowseButton2"
-        Me.CodeTextEdit.Name = "CodeTextEdit"
-        Me.QuantitySpinEdit.Name = "QuantitySpinEdit"
-        Me.QuantityLabel.Name = "QuantityLabel"
-        Me.IncrementButton.Name = "IncrementButton"
-        Me.DescriptionTextEdit.Name = "DescriptionTextEdit"
-        Me.SupplierTextEdit.Name = "SupplierTextEdit"
-        Me.SupplierLabel.Name = "SupplierLabel"
-        Me.PriceSpinEdit.Name = "PriceSpinEdit"
-        Me.PriceLabel.Name = "PriceLabel"
-        Me.ResetButton2.Name = "ResetButton2"
-        Me.ExtraTextEdit.Name = "ExtraTextEdit"
-        Me.UnitTextEdit.Name = "UnitTextEdit"
-        Me.UnitLabel.Name = "UnitLabel"
-        Me.NoteTextEdit.Name = "NoteTextEdit"
-        Me.DetailsLabel.Name = "DetailsLabel"
-        Me.HintLabel2.Name = "HintLabel2"
-        Me.StockSpinEdit.Name = "StockSpinEdit"
-        Me.ClearButton.Name = "ClearButton"
-        Me.ColorTextEdit.Name = "ColorTextEdit"
-        Me.WeightSpinEdit.Name = "WeightSpinEdit"
-        Me.SearchButton.Name = "SearchButton"
-        Me.SizeTextEdit.Name = "SizeTextEdit"
-        Me.SizeLabel.Name = "SizeLabel"
-        Me.WeightLabel.Name = "WeightLabel"
-        Me.LengthSpinEdit.Name = "LengthSpinEdit"
-        Me.ApplyButton2.Name = "ApplyButton2"
-        Me.ExtraTextEdit2.Name = "ExtraTextEdit2"
-        Me.HeightSpinEdit.Name = "HeightSpinEdit"
-        Me.CancelButton.Name = "CancelButton"
-        Me.ModelTextEdit.Name = "ModelTextEdit"
-        Me.RefreshButton.Name = "RefreshButton"
-        Me.ModelLabel.Name = "ModelLabel"
-        Me.CommentTextEdit.Name = "CommentTextEdit"
-        Me.ExportButton.Name = "ExportButton"
-        Me.CommentLabel.Name = "CommentLabel"
-        Me.GetFourthLookUpEdit.Name = "GroupLookUp"
-        Me.GroupLabel.Name = "GroupLabel"
-        Me.ProviderTextEdit.Name = "ProviderTextEdit"
-        Me.ProviderLabel.Name = "ProviderLabel"
-        Me.StatusLookUp.Name = "StatusLookUp"
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.PrintButton.Name = "PrintButton"
-        Me.LocationTextEdit.Name = "LocationTextEdit"
-        Me.LocationLabel.Name = "LocationLabel"
-        Me.TagTextEdit.Name = "TagTextEdit"
-        Me.TagLabel.Name = "TagLabel"
-        Me.BatchTextEdit.Name = "BatchTextEdit"
-        Me.BatchLabel.Name = "BatchLabel"
-        Me.DeleteButton.Name = "DeleteButton"
-        Me.ExtraTextEdit3.Name = "ExtraTextEdit3"
-        Me.label8.Name = "label8"
-        Me.lookUpEdit8.Name = "lookUpEdit8"
-        Me.groupControl11.Name = "groupControl11"
-        Me.labelControl17.Name = "labelControl17"
-        Me.textEdit12.Name = "textEdit12"
-        Me.labelControl18.Name = "labelControl18"
-        Me.textEdit13.Name = "textEdit13"
-        Me.labelControl19.Name = "labelControl19"
-        Me.textEdit14.Name = "textEdit14"
-        Me.labelControl20.Name = "labelControl20"
-        Me.textEdit15.Name = "textEdit15"
-        Me.groupControl12.Name = "groupControl12"
-        Me.spinEdit5.Name = "spinEdit5"
-        Me.label9.Name = "label9"
-        Me.textEdit16.Name = "textEdit16"
-        Me.labelControl21.Name = "labelControl21"
-        Me.textEdit17.Name = "textEdit17"
-        Me.labelControl22.Name = "labelControl22"
-        Me.groupControl13.Name = "groupControl13"
-        Me.spinEdit6.Name = "spinEdit6"
-        Me.label10.Name = "label10"
-        Me.textEdit18.Name = "textEdit18"
-        Me.labelControl23.Name = "labelControl23"
-        Me.textEdit19.Name = "textEdit19"
-        Me.labelControl24.Name = "labelControl24"
-        Me.groupControl14.Name = "groupControl14"
-        Me.spinEdit7.Name = "spinEdit7"
-        Me.label11.Name = "label11"
-        Me.textEdit20.Name = "textEdit20"
-        Me.labelControl25.Name = "labelControl25"
-        Me.textEdit21.Name = "textEdit21"
-        Me.labelControl26.Name = "labelControl26"
-        Me.groupControl15.Name = "groupControl15"
-        Me.colorEdit1.Name = "colorEdit1"
-        Me.label12.Name = "label12"
-        Me.colorEdit2.Name = "colorEdit2"
-        Me.label13.Name = "label13"
-        Me.checkEdit4.Name = "checkEdit4"
-        Me.colorEdit3.Name = "colorEdit3"
-        Me.label14.Name = "label14"
-        Me.checkEdit5.Name = "checkEdit5"
-        Me.checkEdit6.Name = "checkEdit6"
-        Me.checkEdit7.Name = "checkEdit7"
-        Me.colorEdit4.Name = "colorEdit4"
-        Me.label15.Name = "label15"
-        Me.colorEdit5.Name = "colorEdit5"
-        Me.label16.Name = "label16"
-        Me.colorEdit6.Name = "colorEdit6"
-        Me.label17.Name = "label17"
-        Me.colorEdit7.Name = "colorEdit7"
-        Me.label18.Name = "label18"
-        Me.colorEdit8.Name = "colorEdit8"
-        Me.label19.Name = "label19"
-        Me.colorEdit9.Name = "colorEdit9"
-        Me.label20.Name = "label20"
-        Me.colorEdit10.Name = "colorEdit10"
-        Me.label21.Name = "label21"
-        Me.colorEdit11.Name = "colorEdit11"
-        Me.label22.Name = "label22"
-        Me.colorEdit12.Name = "colorEdit12"
-        Me.label23.Name = "label23"
-        Me.checkEdit8.Name = "checkEdit8"
-        Me.colorEdit13.Name = "colorEdit13"
-        Me.label24.Name = "label24"
-        Me.colorEdit14.Name = "colorEdit14"
-        Me.label25.Name = "label25"
-        Me.colorEdit15.Name = "colorEdit15"
-        Me.label26.Name = "label26"
-        Me.simpleButton1.Name = "simpleButton1"
-        Me.simpleButton2.Name = "simpleButton2"
-        Me.simpleButton3.Name = "simpleButton3"
-        Me.simpleButton4.Name = "simpleButton4"
-        Me.simpleButton5.Name = "simpleButton5"
-        Me.labelControl27.Name = "labelControl27"
-        Me.lookUpEdit9.Name = "lookUpEdit9"
-        Me.labelControl28.Name = "labelControl28"
-        Me.GetLookUpEdit80.Name = "lookUpEdit10"
-        Me.labelControl29.Name = "labelControl29"
-        Me.GetLookUpEdit82.Name = "lookUpEdit11"
-        Me._groupControl16.Name = "_groupControl16"
-        Me._label27.Name = "_label27"
-        Me._label28.Name = "_label28"
-        Me._label29.Name = "_label29"
-        Me._label30.Name = "_label30"
-        Me._label31.Name = "_label31"
-        Me._label32.Name = "_label32"
-        Me._label33.Name = "_label33"
-        Me.txtQtyUnit.Name = "txtQtyUnit"
-        Me._textEdit22.Name = "_textEdit22"
-        Me._labelControl30.Name = "_labelControl30"
-        Me._label35.Name = "_label35"
-        Me.GetFifthLookUpEdit.Name = "_lookUpEdit12"
-        Me.txtAliasDisplay.Name = "txtAliasDisplay"
-        Me._labelControl31.Name = "_labelControl31"
-        Me.txtAliasItmcode.Name = "txtAliasItmcode"
-        Me.LabelControl118.Name = "LabelControl118"
-        Me.txtPriceSaleMin.Name = "txtPriceSaleMin"
-        Me.LabelControl113.Name = "LabelControl113"
-        Me.txtPriceSaleMax.Name = "txtPriceSaleMax"
-        Me.LabelControl114.Name = "LabelControl114"
-        Me.txtPriceBuyDF.Name = "txtPriceBuyDF"
-        Me._labelControl35.Name = "_labelControl35"
-        Me.txtPriceBuyCT.Name = "txtPriceBuyCT"
-        Me._labelControl36.Name = "_labelControl36"
-        Me.txtPricePV.Name = "txtPricePV"
-        Me.LabelControl117.Name = "LabelControl117"
-        Me.txtPriceCTML.Name = "txtPriceCTML"
-        Me.LabelControl116.Name = "LabelControl116"
-        Me.txtPriceDF.Name = "txtPriceDF"
-        Me.LabelControl115.Name = "LabelControl115"
-        Me._textEdit32.Name = "_textEdit32"
-        Me.LabelControl120.Name = "LabelControl120"
-        Me.txtPriceAgency.Name = "txtPriceAgency"
-        Me.LabelControl121.Name = "LabelControl121"
-        Me.txtPriceNPP.Name = "txtPriceNPP"
-        Me.LabelControl122.Name = "LabelControl122"
-        Me.txtPriceHotNPP.Name = "txtPriceHotNPP"
-        Me._labelControl43.Name = "_labelControl43"
-        Me.txtPriceLevel1.Name = "txtPriceLevel1"
-        Me._labelControl44.Name = "_labelControl44"
-        Me.txtPriceLevel2.Name = "txtPriceLevel2"
-        Me.LabelControl125.Name = "LabelControl125"
-        Me.txtPriceLevel3.Name = "txtPriceLevel3"
-        Me.LabelControl126.Name = "LabelControl126"
-        Me.gcAdShop.Name = "gcAdShop"
-        Me._colorEdit16.Name = "_colorEdit16"
-        Me.lblBackgroundColor.Name = "lblBackgroundColor"
-        Me._colorEdit17.Name = "_colorEdit17"
-        Me.lblTextColor.Name = "lblTextColor"
-        Me._colorEdit18.Name = "_colorEdit18"
-        Me._label38.Name = "_label38"
-        Me.chkHideOnWebsite.Name = "chkHideOnWebsite"
-        Me.spnPercentDisCountCT.Name = "spnPercentDisCountCT"
-        Me.lblPriceCT.Name = "lblPriceCT"
-        Me.lblPriceCTCurrency.Name = "lblPriceCTCurrency"
-        Me.LabelControl124.Name = "LabelControl124"
-        Me._textEdit40.Name = "_textEdit40"
-        Me.LabelControl127.Name = "LabelControl127"
-        Me.btnPriceNPP.Name = "btnPriceNPP"
-        Me.chkIsNotDiscount.Name = "chkIsNotDiscount"
-        Me.txtPriceFinal.Name = "txtPriceFinal"
-        Me._labelControl49.Name = "_labelControl49"
-        Me._textEdit42.Name = "_textEdit42"
-        Me._labelControl50.Name = "_labelControl50"
-        Me.gcAliasUnit.Name = "gcAliasUnit"
-        Me._label40.Name = "_label40"
-        Me.GetSixthLookUpEdit.Name = "lkeUnitIvt"
-        Me.lblUom.Name = "lblUom"
-        Me.GetLookUp1.Name = "lkeUom"
-        Me.lblItmGrpCode.Name = "lblItmGrpCode"
-        Me.Lookup1.Name = "lkeCategoryItmAlias"
-        Me.lblItmCategory.Name = "lblItmCategory"
-        Me.GetLookUp3.Name = "lkeItmCategory"
-        Me.lblItmType.Name = "lblItmType"
-        Me.GetLookUp2.Name = "lkeItmType"
-        Me._simpleButton7.Name = "_simpleButton7"
-        Me.txtSkuAlias.Name = "txtSkuAlias"
-        Me.lblSkuAlias.Name = "lblSkuAlias"
-        Me.btnAddAliasItem.Name = "btnAddAliasItem"
-        Me.txtBarcodeAlias.Name = "txtBarcodeAlias"
-        Me.btnorderProductAlias.Name = "btnorderProductAlias"
-        Me.onglet_dash.Name = "onglet_dash"
-        Me.onglet_dash_txt.Name = "onglet_dash_txt"
-        Me.simpleButton10.Name = "simpleButton10"
-        Me.onglet_dashtxt4.Name = "onglet_dashtxt4"
-        Me.onglet_dashtxt3.Name = "onglet_dashtxt3"
-        Me.onglet_dashtxt2.Name = "onglet_dashtxt2"
-        Me.onglet_dashtxt1.Name = "onglet_dashtxt1"
-        Me.onglet_dash_lab.Name = "onglet_dash_lab"
-        Me.simpleButton13.Name = "simpleButton13"
-        Me.textEdit49.Name = "textEdit49"
-        Me.simpleButton14.Name = "simpleButton14"
-        Me.textEdit50.Name = "textEdit50"
-        Me.simpleButton15.Name = "simpleButton15"
-        Me.textEdit51.Name = "textEdit51"
-        Me.label45.Name = "label45"
-        Me.CompareThemeLookUp.Name = "lang_cmb"
-        Me.simpleButton16.Name = "simpleButton16"
-        Me.textEdit52.Name = "textEdit52"
-        Me.appli.Name = "appli"
-        Me.groupControl19.Name = "groupControl19"
-        Me.labelControl53.Name = "labelControl53"
-        Me.simpleButton17.Name = "simpleButton17"
-        Me.textEdit53.Name = "textEdit53"
-        Me.bestwebvendu.Name = "bestwebvendu"
-        Me.simpleButton18.Name = "simpleButton18"
-        Me.textEdit54.Name = "textEdit54"
-        Me.labelControl55.Name = "labelControl55"
-        Me.simpleButton19.Name = "simpleButton19"
-        Me.textEdit55.Name = "textEdit55"
-        Me.labelControl56.Name = "labelControl56"
-        Me.simpleButton20.Name = "simpleButton20"
-        Me.textEdit56.Name = "textEdit56"
-        Me.labelControl57.Name = "labelControl57"
-        Me.simpleButton21.Name = "simpleButton21"
-        Me.textEdit57.Name = "textEdit57"
-        Me.labelControl58.Name = "labelControl58"
-        Me.simpleButton22.Name = "simpleButton22"
-        Me.textEdit58.Name = "textEdit58"
-        Me.labelControl59.Name = "labelControl59"
-        Me.simpleButton23.Name = "simpleButton23"
-        Me.textEdit59.Name = "textEdit59"
-        Me.labelControl60.Name = "labelControl60"
-        Me.simpleButton24.Name = "simpleButton24"
-        Me.textEdit60.Name = "textEdit60"
-        Me.labelControl61.Name = "labelControl61"
-        Me.simpleButton25.Name = "simpleButton25"
-        Me.textEdit61.Name = "textEdit61"
-        Me.labelControl62.Name = "labelControl62"
-        Me.simpleButton26.Name = "simpleButton26"
-        Me.textEdit62.Name = "textEdit62"
-        Me.label46.Name = "label46"
-        Me.simpleButton27.Name = "simpleButton27"
-        Me.textEdit63.Name = "textEdit63"
-        Me.labelControl63.Name = "labelControl63"
-        Me.simpleButton28.Name = "simpleButton28"
-        Me.textEdit64.Name = "textEdit64"
-        Me.labelControl64.Name = "labelControl64"
-        Me.simpleButton29.Name = "simpleButton29"
-        Me.textEdit65.Name = "textEdit65"
-        Me.label47.Name = "label47"
-        Me.simpleButton30.Name = "simpleButton30"
-        Me.textEdit66.Name = "textEdit66"
-        Me.labelControl65.Name = "labelControl65"
-        Me.simpleButton31.Name = "simpleButton31"
-        Me.textEdit67.Name = "textEdit67"
-        Me._simpleButton32.Name = "_simpleButton32"
-        Me._textEdit68.Name = "_textEdit68"
-        Me._label48.Name = "_label48"
-        Me._simpleButton33.Name = "_simpleButton33"
-        Me._textEdit69.Name = "_textEdit69"
-        Me._label49.Name = "_label49"
-        Me._groupControl20.Name = "_groupControl20"
-        Me._labelControl66.Name = "_labelControl66"
-        Me._textEdit70.Name = "_textEdit70"
-        Me._textEdit71.Name = "_textEdit71"
-        Me._labelControl67.Name = "_labelControl67"
-        Me._groupControl21.Name = "_groupControl21"
-        Me._groupControl22.Name = "_groupControl22"
-        Me._label50.Name = "_label50"
-        Me._checkEdit11.Name = "_checkEdit11"
-        Me.OptionLookUpEdit1.Name = "_lookUpEdit19"
-        Me._labelControl68.Name = "_labelControl68"
-        Me._groupControl23.Name = "_groupControl23"
-        Me._colorEdit19.Name = "_colorEdit19"
-        Me._label51.Name = "_label51"
-        Me._checkEdit12.Name = "_checkEdit12"
-        Me._colorEdit20.Name = "_colorEdit20"
-        Me._label52.Name = "_label52"
-        Me._textEdit72.Name = "_textEdit72"
-        Me._labelControl69.Name = "_labelControl69"
-        Me._labelControl70.Name = "_labelControl70"
-        Me._simpleButton34.Name = "_simpleButton34"
-        Me._textEdit73.Name = "_textEdit73"
-        Me._simpleButton35.Name = "_simpleButton35"
-        Me._textEdit74.Name = "_textEdit74"
-        Me._label53.Name = "_label53"
-        Me._labelControl71.Name = "_labelControl71"
-        Me._simpleButton36.Name = "_simpleButton36"
-        Me._textEdit75.Name = "_textEdit75"
-        Me._labelControl72.Name = "_labelControl72"
-        Me._simpleButton37.Name = "_simpleButton37"
-        Me._textEdit76.Name = "_textEdit76"
-        Me._groupControl24.Name = "_groupControl24"
-        Me._checkEdit13.Name = "_checkEdit13"
-        Me._textEdit77.Name = "_textEdit77"
-        Me._simpleButton38.Name = "_simpleButton38"
-        Me._labelControl73.Name = "_labelControl73"
-        Me._simpleButton39.Name = "_simpleButton39"
-        Me._groupControl25.Name = "_groupControl25"
-        Me._label54.Name = "_label54"
-        Me.OptionLookUpEdit2.Name = "_lookUpEdit20"
-        Me._colorEdit21.Name = "_colorEdit21"
-        Me._label55.Name = "_label55"
-        Me._colorEdit22.Name = "_colorEdit22"
-        Me._label56.Name = "_label56"
-        Me._colorEdit23.Name = "_colorEdit23"
-        Me._label57.Name = "_label57"
-        Me._checkEdit14.Name = "_checkEdit14"
-        Me._spinEdit9.Name = "_spinEdit9"
-        Me._label58.Name = "_label58"
-        Me._textEdit78.Name = "_textEdit78"
-        Me._labelControl74.Name = "_labelControl74"
-        Me._textEdit79.Name = "_textEdit79"
-        Me._labelControl75.Name = "_labelControl75"
-        Me._checkEdit15.Name = "_checkEdit15"
-        Me._checkEdit16.Name = "_checkEdit16"
-        Me._labelControl76.Name = "_labelControl76"
-        Me._checkEdit17.Name = "_checkEdit17"
-        Me._simpleButton40.Name = "_simpleButton40"
-        Me._textEdit80.Name = "_textEdit80"
-        Me._labelControl77.Name = "_labelControl77"
-        Me._simpleButton41.Name = "_simpleButton41"
-        Me._groupControl26.Name = "_groupControl26"
-        Me._label59.Name = "_label59"
-        Me.OptionLookUpEdit3.Name = "_lookUpEdit21"
-        Me._colorEdit24.Name = "_colorEdit24"
-        Me._label60.Name = "_label60"
-        Me._colorEdit25.Name = "_colorEdit25"
-        Me._label61.Name = "_label61"
-        Me.CE_BarkodTamamenYapistirIsareti.Name = "CE_BarkodTamamenYapistirIsareti"
-        Me.ChEd_BarkodTamamenYapistirIsareti.Name = "ChEd_BarkodTamamenYapistirIsareti"
-        Me.SE_BarkodTamamenYapistirIsareti.Name = "SE_BarkodTamamenYapistirIsareti"
-        Me.TE_BarkodTamamenYapistirIsaretinden_Sonra.Name = "TE_BarkodTamamenYapistirIsaretinden_Sonra"
-        Me.LabelControl103.Name = "LabelControl103"
-        Me.textEdit82.Name = "textEdit82"
-        Me.LabelControl102.Name = "LabelControl102"
-        Me.SimpleButton11.Name = "SimpleButton11"
-        Me.TE_BarkodTamamenYapisma.Name = "TE_BarkodTamamenYapisma"
-        Me.ChEd_BarkodTamamenYapisma.Name = "ChEd_BarkodTamamenYapisma"
-        Me.checkEdit20.Name = "checkEdit20"
-        Me.TE_RastgelePart.Name = "TE_RastgelePart"
-        Me.LabelControl139.Name = "LabelControl139"
-        Me.TE_TUMU_Part.Name = "TE_TUMU_Part"
-        Me.LabelControl132.Name = "LabelControl132"
-        Me.simpleButton43.Name = "simpleButton43"
-        Me.PnlControl7.Name = "PnlControl7"
-        Me.L_Renk_Secildi.Name = "L_Renk_Secildi"
-        Me.LookupEdit5.Name = "LookupEdit5"
-        Me.colorEdit27.Name = "colorEdit27"
-        Me.label66.Name = "label66"
-        Me.colorEdit28.Name = "colorEdit28"
-        Me.label67.Name = "label67"
-        Me.colorEdit29.Name = "colorEdit29"
-        Me.label68.Name = "label68"
-        Me.checkEdit21.Name = "checkEdit21"
-        Me.spinEdit11.Name = "spinEdit11"
-        Me.label69.Name = "label69"
-        Me.textEdit86.Name = "textEdit86"
-        Me.labelControl82.Name = "labelControl82"
-        Me.textEdit87.Name = "textEdit87"
-        Me.labelControl83.Name = "labelControl83"
-        Me.simpleButton44.Name = "simpleButton44"
-        Me.TE_RenkListesi_RenkNoKodu.Name = "TE_RenkListesi_RenkNoKodu"
-        Me.labelControl84.Name = "labelControl84"
-        Me.groupControl28.Name = "groupControl28"
-        Me.textEdit89.Name = "textEdit89"
-        Me.TE_RenkListesi_ListedeGorunecekRenk.Name = "TE_RenkListesi_ListedeGorunecekRenk"
-        Me.LabelControl51.Name = "LabelControl51"
-        Me.labelControl87.Name = "labelControl87"
-        Me.simpleButton45.Name = "simpleButton45"
-        Me.textEdit91.Name = "textEdit91"
-        Me.textEdit92.Name = "textEdit92"
-        Me.labelControl88.Name = "labelControl88"
-        Me.groupControl29.Name = "groupControl29"
-        Me.textEdit93.Name = "textEdit93"
-        Me.textEdit94.Name = "textEdit94"
-        Me.labelControl89.Name = "labelControl89"
-        Me.labelControl90.Name = "labelControl90"
-        Me.label70.Name = "label70"
-        Me.OptionLookUpEdit4.Name = "lookUpEdit23"
-        Me.checkEdit22.Name = "checkEdit22"
-        Me.groupControl30.Name = "groupControl30"
-        Me.lookUpEdit24.Name = "lookUpEdit24"
-        Me.labelControl91.Name = "labelControl91"
-        Me.labelControl92.Name = "labelControl92"
-        Me.lookUpEdit25.Name = "lookUpEdit25"
-        Me.simpleButton46.Name = "simpleButton46"
-        Me.textEdit95.Name = "textEdit95"
-        Me.labelControl93.Name = "labelControl93"
-        Me.simpleButton47.Name = "simpleButton47"
-        Me.groupControl31.Name = "groupControl31"
-        Me.label71.Name = "label71"
-        Me.lookUpEdit26.Name = "lookUpEdit26"
-        Me.colorEdit30.Name = "colorEdit30"
-        Me.label72.Name = "label72"
-        Me.colorEdit31.Name = "colorEdit31"
-        Me.label73.Name = "label73"
-        Me.colorEdit32.Name = "colorEdit32"
-        Me.label74.Name = "label74"
-        Me.checkEdit23.Name = "checkEdit23"
-        Me.spinEdit12.Name = "spinEdit12"
-        Me.label75.Name = "label75"
-        Me.textEdit96.Name = "textEdit96"
-        Me.labelControl94.Name = "labelControl94"
-        Me.textEdit97.Name = "textEdit97"
-        Me.labelControl95.Name = "labelControl95"
-        Me.spinEdit13.Name = "spinEdit13"
-        Me.spinEdit14.Name = "spinEdit14"
-        Me.spinEdit15.Name = "spinEdit15"
-        Me.spinEdit16.Name = "spinEdit16"
-        Me.spinEdit17.Name = "spinEdit17"
-        Me.spinEdit18.Name = "spinEdit18"
-        Me.spinEdit19.Name = "spinEdit19"
-        Me.spinEdit20.Name = "spinEdit20"
-        Me.spinEdit21.Name = "spinEdit21"
-        Me.spinEdit22.Name = "spinEdit22"
-        Me.spinEdit23.Name = "spinEdit23"
-        Me.spinEdit24.Name = "spinEdit24"
-        Me.spinEdit25.Name = "spinEdit25"
-        Me.spinEdit26.Name = "spinEdit26"
-        Me.labelControl96.Name = "labelControl96"
-        Me.spinEdit27.Name = "spinEdit27"
-        Me.spinEdit28.Name = "spinEdit28"
-        Me.spinEdit29.Name = "spinEdit29"
-        Me.spinEdit30.Name = "spinEdit30"
-        Me.spinEdit31.Name = "spinEdit31"
-        Me.spinEdit32.Name = "spinEdit32"
-        Me.spinEdit33.Name = "spinEdit33"
-        Me.spinEdit34.Name = "spinEdit34"
-        Me.spinEdit35.Name = "spinEdit35"
-        Me.spinEdit36.Name = "spinEdit36"
-        Me.spinEdit37.Name = "spinEdit37"
-        Me.spinEdit38.Name = "spinEdit38"
-        Me.spinEdit39.Name = "spinEdit39"
-        Me.spinEdit40.Name = "spinEdit40"
-        Me.spinEdit41.Name = "spinEdit41"
-        Me.spinEdit42.Name = "spinEdit42"
-        Me.spinEdit43.Name = "spinEdit43"
-        Me.checkEdit24.Name = "checkEdit24"
-        Me.checkEdit25.Name = "checkEdit25"
-        Me.checkEdit26.Name = "checkEdit26"
-        Me.checkEdit27.Name = "checkEdit27"
-        Me.checkEdit28.Name = "checkEdit28"
-        Me.checkEdit29.Name = "checkEdit29"
-        Me.checkEdit30.Name = "checkEdit30"
-        Me.checkEdit31.Name = "checkEdit31"
-        Me.checkEdit32.Name = "checkEdit32"
-        Me.spinEdit44.Name = "spinEdit44"
-        Me.labelControl97.Name = "labelControl97"
-        Me.simpleButton48.Name = "simpleButton48"
-        Me.textEdit98.Name = "textEdit98"
-        Me.textEdit99.Name = "textEdit99"
-        Me.labelControl98.Name = "labelControl98"
-        Me.textEdit100.Name = "textEdit100"
-        Me.labelControl99.Name = "labelControl99"
-        Me.label76.Name = "label76"
-        Me.lookUpEdit51.Name = "lookUpEdit51"
-        Me.spinEdit45.Name = "spinEdit45"
-        Me.label77.Name = "label77"
-        Me.spinEdit46.Name = "spinEdit46"
-        Me.label78.Name = "label78"
-        Me.checkEdit33.Name = "checkEdit33"
-        Me.checkEdit34.Name = "checkEdit34"
-        Me.groupControl32.Name = "groupControl32"
-        Me.labelControl100.Name = "labelControl100"
-        Me.labelControl101.Name = "labelControl101"
-        Me.spinEdit47.Name = "spinEdit47"
-        Me.spinEdit48.Name = "spinEdit48"
-        Me.label79.Name = "label79"
-        Me.textEdit101.Name = "textEdit101"
-        Me.checkEdit35.Name = "checkEdit35"
-        Me.checkEdit36.Name = "checkEdit36"
-        Me.spinEdit49.Name = "spinEdit49"
-        Me.simpleButton49.Name = "simpleButton49"
-        Me.textEdit102.Name = "textEdit102"
-        Me.spinEdit50.Name = "spinEdit50"
-        Me.label80.Name = "label80"
-        Me.groupControl33.Name = "groupControl33"
-        Me.textEdit103.Name = "textEdit103"
-        Me.textEdit104.Name = "textEdit104"
-        Me.labelControl104.Name = "labelControl104"
-        Me.colorEdit33.Name = "colorEdit33"
-        Me.label81.Name = "label81"
-        Me.checkEdit37.Name = "checkEdit37"
-        Me.spinEdit51.Name = "spinEdit51"
-        Me.label82.Name = "label82"
-        Me.textEdit105.Name = "textEdit105"
-        Me.labelControl105.Name = "labelControl105"
-        Me.groupControl34.Name = "groupControl34"
-        Me.TitleTextBox.Name = "TitleTextBox"
-        Me.SubtitleTextBox.Name = "SubtitleTextBox"
-        Me.TitleLabel3.Name = "TitleLabel3"
-        Me.SubtitleLabel.Name = "SubtitleLabel"
-        Me.FirstActionButton.Name = "FirstActionButton"
-        Me.PrimaryGroup.Name = "PrimaryGroup"
-        Me.PrimaryColorPicker.Name = "PrimaryColorPicker"
-        Me.PrimaryColorLabel.Name = "PrimaryColorLabel"
-        Me.SecondaryColorPicker.Name = "SecondaryColorPicker"
-        Me.SecondaryColorLabel.Name = "SecondaryColorLabel"
-        Me.AccentColorPicker.Name = "AccentColorPicker"
-        Me.AccentColorLabel.Name = "AccentColorLabel"
-        Me.EnableCheckBox.Name = "EnableCheckBox"
-        Me.WidthSpinner.Name = "WidthSpinner"
-        Me.WidthLabel.Name = "WidthLabel"
-        Me.NameInputTextBox.Name = "NameInputTextBox"
-        Me.NameLabel.Name = "NameLabel"
-        Me.PathLabel.Name = "PathLabel"
-        Me.BrowseButton.Name = "BrowseButton"
-        Me.SecondaryGroup.Name = "SecondaryGroup"
-        Me.HeaderColorPicker.Name = "HeaderColorPicker"
-        Me.HeaderColorLabel.Name = "HeaderColorLabel"
-        Me.FooterColorPicker.Name = "FooterColorPicker"
-        Me.FooterColorLabel.Name = "FooterColorLabel"
-        Me.BorderColorPicker.Name = "BorderColorPicker"
-        Me.BorderColorLabel.Name = "BorderColorLabel"
-        Me.ShowBorderCheckBox.Name = "ShowBorderCheckBox"
-        Me.BorderWidthSpinner.Name = "BorderWidthSpinner"
-        Me.BorderWidthLabel.Name = "BorderWidthLabel"
-        Me.UrlTextBox.Name = "UrlTextBox"
-        Me.UrlLabel.Name = "UrlLabel"
-        Me.PortTextBox.Name = "PortTextBox"
-        Me.PortLabel.Name = "PortLabel"
-        Me.UseSslCheckBox.Name = "UseSslCheckBox"
-        Me.UseSslLabel.Name = "UseSslLabel"
-        Me.SaveButton.Name = "SaveButton"
-        Me.TimeoutTextBox.Name = "TimeoutTextBox"
-        Me.ResetButton.Name = "ResetButton"
-        Me.AdvancedGroup.Name = "AdvancedGroup"
-        Me.ShadowColorPicker.Name = "ShadowColorPicker"
-        Me.ShadowColorLabel.Name = "ShadowColorLabel"
-        Me.GlowColorPicker.Name = "GlowColorPicker"
-        Me.GlowColorLabel.Name = "GlowColorLabel"
-        Me.OutlineColorPicker.Name = "OutlineColorPicker"
-        Me.OutlineColorLabel.Name = "OutlineColorLabel"
-        Me.ShowShadowCheckBox.Name = "ShowShadowCheckBox"
-        Me.ShadowOffsetSpinner.Name = "ShadowOffsetSpinner"
-        Me.ShadowOffsetLabel.Name = "ShadowOffsetLabel"
-        Me.LabelTextBox.Name = "LabelTextBox"
-        Me.LabelTextLabel.Name = "LabelTextLabel"
-        Me.ValueTextBox.Name = "ValueTextBox"
-        Me.ValueLabel.Name = "ValueLabel"
-        Me.TooltipTextBox.Name = "TooltipTextBox"
-        Me.HintTextBox.Name = "HintTextBox"
-        Me.HintLabel.Name = "HintLabel"
-        Me.TooltipLabel.Name = "TooltipLabel"
-        Me.CaptionTextBox.Name = "CaptionTextBox"
-        Me.CaptionLabel.Name = "CaptionLabel"
-        Me.DescriptionTextBox.Name = "DescriptionTextBox"
-        Me.CaptionTextLabel.Name = "CaptionTextLabel"
-        Me.ExtrasGroup.Name = "ExtrasGroup"
-        Me.ThemeComboBox.Name = "ThemeComboBox"
-        Me.ThemeLabel2.Name = "ThemeLabel2"
-        Me.ApplyButton.Name = "ApplyButton"
-        Me.MaxLengthTextBox.Name = "MaxLengthTextBox"
-        Me.MaxLengthLabel.Name = "MaxLengthLabel"
-        Me.FooterGroup.Name = "FooterGroup"
-        Me.LocaleTextBox.Name = "LocaleTextBox"
-        Me.LocaleLabel.Name = "LocaleLabel"
-        Me.MinValueTextBox.Name = "MinValueTextBox"
-        Me.MinValueLabel.Name = "MinValueLabel"
-        Me.ConfirmGroup.Name = "ConfirmGroup"
-        Me.ConfirmLabel.Name = "ConfirmLabel"
-        Me.RetryCountSpinner.Name = "RetryCountSpinner"
-        Me.RetryDelayTextBox.Name = "RetryDelayTextBox"
-        Me.RetryDelayLabel.Name = "RetryDelayLabel"
-        Me.ProxyTextBox.Name = "ProxyTextBox"
-        Me.ProxyLabel.Name = "ProxyLabel"
-        Me.CloseButton.Name = "CloseButton"
-        Me.HelpButton.Name = "HelpButton"
-        Me._textEdit1.Name = "_textEdit1"
-        Me._labelControl1.Name = "_labelControl1"
-        Me._textEdit2.Name = "_textEdit2"
-        Me._labelControl2.Name = "_labelControl2"
-        Me._groupControl1.Name = "_groupControl1"
-        Me._spinEdit1.Name = "_spinEdit1"
-        Me._label1.Name = "_label1"
-        Me._checkEdit1.Name = "_checkEdit1"
-        Me._groupControl2.Name = "_groupControl2"
-        Me._spinEdit2.Name = "_spinEdit2"
-        Me._label2.Name = "_label2"
-        Me._textEdit3.Name = "_textEdit3"
-        Me._labelControl3.Name = "_labelControl3"
-        Me._textEdit4.Name = "_textEdit4"
-        Me._labelControl4.Name = "_labelControl4"
-        Me._lookUpEdit1.Name = "_lookUpEdit1"
-        Me._labelControl5.Name = "_labelControl5"
-        Me._labelControl6.Name = "_labelControl6"
-        Me._lookUpEdit2.Name = "_lookUpEdit2"
-        Me._labelControl7.Name = "_labelControl7"
-        Me._searchLookUpEdit1.Name = "_searchLookUpEdit1"
-        Me._labelControl8.Name = "_labelControl8"
-        Me._lookUpEdit3.Name = "_lookUpEdit3"
-        Me._labelControl9.Name = "_labelControl9"
-        Me._textEdit5.Name = "_textEdit5"
-        Me._labelControl10.Name = "_labelControl10"
-        Me._textEdit6.Name = "_textEdit6"
-        Me._labelControl11.Name = "_labelControl11"
-        Me._lookUpEdit4.Name = "_lookUpEdit4"
-        Me._groupControl3.Name = "_groupControl3"
-        Me._textEdit7.Name = "_textEdit7"
-        Me._labelControl12.Name = "_labelControl12"
-        Me._textEdit8.Name = "_textEdit8"
-        Me._labelControl13.Name = "_labelControl13"
-        Me._groupControl4.Name = "_groupControl4"
-        Me._textEdit9.Name = "_textEdit9"
-        Me._labelControl14.Name = "_labelControl14"
-        Me._textEdit10.Name = "_textEdit10"
-        Me._labelControl15.Name = "_labelControl15"
-        Me._groupControl5.Name = "_groupControl5"
-        Me._groupControl6.Name = "_groupControl6"
-        Me._groupControl7.Name = "_groupControl7"
-        Me._groupControl8.Name = "_groupControl8"
-        Me._groupControl9.Name = "_groupControl9"
-        Me._groupControl10.Name = "_groupControl10"
-        Me._spinEdit3.Name = "_spinEdit3"
-        Me._label3.Name = "_label3"
-        Me._spinEdit4.Name = "_spinEdit4"
-        Me._label4.Name = "_label4"
-        Me._checkEdit2.Name = "_checkEdit2"
-        Me._textEdit11.Name = "_textEdit11"
-        Me._labelControl16.Name = "_labelControl16"
-        Me._label5.Name = "_label5"
-        Me._label6.Name = "_label6"
-        Me._lookUpEdit6.Name = "_lookUpEdit6"
-        Me._label7.Name = "_label7"
-        Me._lookUpEdit7.Name = "_lookUpEdit7"
-        Me._checkEdit3.Name = "_checkEdit3"
-        Me._label34.Name = "_label34"
-        Me._textEdit23.Name = "_textEdit23"
-        Me._textEdit24.Name = "_textEdit24"
-        Me._labelControl32.Name = "_labelControl32"
-        Me._textEdit25.Name = "_textEdit25"
-        Me._labelControl33.Name = "_labelControl33"
-        Me._textEdit26.Name = "_textEdit26"
-        Me._labelControl34.Name = "_labelControl34"
-        Me._textEdit27.Name = "_textEdit27"
-        Me._textEdit28.Name = "_textEdit28"
-        Me._textEdit29.Name = "_textEdit29"
-        Me._labelControl37.Name = "_labelControl37"
-        Me._textEdit30.Name = "_textEdit30"
-        Me._labelControl38.Name = "_labelControl38"
-        Me._textEdit31.Name = "_textEdit31"
-        Me._labelControl39.Name = "_labelControl39"
-        Me._labelControl40.Name = "_labelControl40"
-        Me._textEdit33.Name = "_textEdit33"
-        Me._labelControl41.Name = "_labelControl41"
-        Me._textEdit34.Name = "_textEdit34"
-        Me._labelControl42.Name = "_labelControl42"
-        Me._textEdit35.Name = "_textEdit35"
-        Me._textEdit36.Name = "_textEdit36"
-        Me._textEdit37.Name = "_textEdit37"
-        Me._labelControl45.Name = "_labelControl45"
-        Me._textEdit38.Name = "_textEdit38"
-        Me._labelControl46.Name = "_labelControl46"
-        Me._groupControl17.Name = "_groupControl17"
-        Me._label36.Name = "_label36"
-        Me._label37.Name = "_label37"
-        Me._checkEdit9.Name = "_checkEdit9"
-        Me._spinEdit8.Name = "_spinEdit8"
-        Me._label39.Name = "_label39"
-        Me._textEdit39.Name = "_textEdit39"
-        Me._labelControl47.Name = "_labelControl47"
-        Me._labelControl48.Name = "_labelControl48"
-        Me._simpleButton6.Name = "_simpleButton6"
-        Me._checkEdit10.Name = "_checkEdit10"
-        Me._textEdit41.Name = "_textEdit41"
-        Me._groupControl18.Name = "_groupControl18"
-        Me._lookUpEdit13.Name = "_lookUpEdit13"
-        Me._label41.Name = "_label41"
-        Me._lookUpEdit14.Name = "_lookUpEdit14"
-        Me._label42.Name = "_label42"
-        Me._lookUpEdit15.Name = "_lookUpEdit15"
-        Me._label43.Name = "_label43"
-        Me._lookUpEdit16.Name = "_lookUpEdit16"
-        Me._label44.Name = "_label44"
-        Me._lookUpEdit17.Name = "_lookUpEdit17"
-        Me._textEdit43.Name = "_textEdit43"
-        Me._simpleButton8.Name = "_simpleButton8"
-        Me._textEdit44.Name = "_textEdit44"
-        Me._label62.Name = "_label62"
-        Me._label63.Name = "_label63"
-        Me._label64.Name = "_label64"
-        Me._labelControl85.Name = "_labelControl85"
-        Me._textEdit106.Name = "_textEdit106"
-        Me._simpleButton50.Name = "_simpleButton50"
-        Me._groupControl36.Name = "_groupControl36"
-        Me._colorEdit37.Name = "_colorEdit37"
-        Me._label87.Name = "_label87"
-        Me._colorEdit38.Name = "_colorEdit38"
-        Me._label88.Name = "_label88"
-        Me._colorEdit39.Name = "_colorEdit39"
-        Me._label89.Name = "_label89"
-        Me._spinEdit53.Name = "_spinEdit53"
-        Me._label90.Name = "_label90"
-        Me._textEdit110.Name = "_textEdit110"
-        Me._labelControl110.Name = "_labelControl110"
-        Me._textEdit111.Name = "_textEdit111"
-        Me._labelControl111.Name = "_labelControl111"
-        Me._checkEdit40.Name = "_checkEdit40"
-        Me._label91.Name = "_label91"
-        Me._simpleButton52.Name = "_simpleButton52"
-        Me._textEdit112.Name = "_textEdit112"
-        Me._simpleButton53.Name = "_simpleButton53"
-        Me._groupControl37.Name = "_groupControl37"
-        Me._colorEdit40.Name = "_colorEdit40"
-        Me._label92.Name = "_label92"
-        Me._colorEdit41.Name = "_colorEdit41"
-        Me._label93.Name = "_label93"
-        Me._colorEdit42.Name = "_colorEdit42"
-        Me._label94.Name = "_label94"
-        Me._checkEdit41.Name = "_checkEdit41"
-        Me._spinEdit54.Name = "_spinEdit54"
-        Me._label95.Name = "_label95"
-        Me._textEdit113.Name = "_textEdit113"
-        Me._labelControl112.Name = "_labelControl112"
-        Me._textEdit114.Name = "_textEdit114"
-        Me._textEdit115.Name = "_textEdit115"
-        Me._textEdit116.Name = "_textEdit116"
-        Me._textEdit117.Name = "_textEdit117"
-        Me._textEdit118.Name = "_textEdit118"
-        Me._groupControl38.Name = "_groupControl38"
-        Me._comboBoxEdit1.Name = "_comboBoxEdit1"
-        Me._simpleButton54.Name = "_simpleButton54"
-        Me._textEdit119.Name = "_textEdit119"
-        Me._labelControl119.Name = "_labelControl119"
-        Me._groupControl39.Name = "_groupControl39"
-        Me._spinEdit55.Name = "_spinEdit55"
-        Me._textEdit122.Name = "_textEdit122"
-        Me._labelControl140.Name = "_labelControl140"
-        Me._labelControl143.Name = "_labelControl143"
-        Me._groupControl48.Name = "_groupControl48"
-        Me.ItemsGrid.Name = "ItemsGrid"
-        Me.HistoryGrid.Name = "HistoryGrid"
-        Me._gridControl1.Name = "_gridControl1"
-        Me._gridControl2.Name = "_gridControl2"
-        Me.MainTabControl.Name = "MainTabControl"
-        Me._tabControl.Name = "_tabControl"
+        Me.Text1 = New DevExpress.XtraEditors.TextEdit()
+        Me.Text16 = New DevExpress.XtraEditors.TextEdit()
+        Me.Combo1 = New DevExpress.XtraEditors.ComboBoxEdit()
+        Me.Spin7 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Check1 = New DevExpress.XtraEditors.CheckEdit()
+        Me.Spin8 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Check3 = New DevExpress.XtraEditors.CheckEdit()
+        Me.Check2 = New DevExpress.XtraEditors.CheckEdit()
+        Me.Check4 = New DevExpress.XtraEditors.CheckEdit()
+        Me.Lookup1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Lookup2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Spin9 = New DevExpress.XtraEditors.SpinEdit()
+        Me.OptionTextEdit43 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetText1 = New DevExpress.XtraEditors.TextEdit()
+        Me.OptionSpinEdit17 = New DevExpress.XtraEditors.SpinEdit()
+        Me.GetColor1 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetColor3 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetColor2 = New DevExpress.XtraEditors.ColorEdit()
+        Me.GetCheck1 = New DevExpress.XtraEditors.CheckEdit()
+        Me.GetText17 = New DevExpress.XtraEditors.TextEdit()
+        Me.GetLookUp3 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GetLookUp1 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.CompareThemeLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ExtraLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.FifteenthPathTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FirstPathTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.FirstStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.FourthPathTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GetFirstLabel = New DevExpress.XtraEditors.LabelControl()
+        Me._labelControl79 = New DevExpress.XtraEditors.LabelControl()
+        Me._labelControl81 = New DevExpress.XtraEditors.LabelControl()
+        Me.GetSecondLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.ModeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.SecondPathTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondStatusLookUp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.StyleEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.StyleEdit2 = New DevExpress.XtraEditors.SpinEdit()
+        Me.TenthPathTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.ThirteenthPathTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TypeLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
+        Me.ItemsGrid.ViewCollection.Add(Me.ItemsGridView)
+        If Me.ItemsGrid.MainView Is Nothing Then Me.ItemsGrid.MainView = Me.ItemsGridView
+        Me.HistoryGrid.ViewCollection.Add(Me.HistoryGridView)
+        If Me.HistoryGrid.MainView Is Nothing Then Me.HistoryGrid.MainView = Me.HistoryGridView
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
-        layout.AutoScroll = True
         layout.Dock = System.Windows.Forms.DockStyle.Fill
-        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.groupControl41, Me.label97, Me.spinEdit56, Me.textEdit124, Me.colorEdit43, Me.colorEdit44, _
-            Me.textEdit125, Me.colorEdit45, Me.label98, Me.textEdit126, Me.spinEdit57, Me.spinEdit58, _
-            Me.textEdit127, Me.spinEdit59, Me.spinEdit60, Me.textEdit128, Me.spinEdit61, Me.label99, _
-            Me.textEdit129, Me.colorEdit46, Me.colorEdit47, Me.colorEdit48, Me.colorEdit49, Me.colorEdit50, _
-            Me.label100, Me.colorEdit51, Me.colorEdit52, Me.colorEdit53, Me.colorEdit54, Me.colorEdit55, _
-            Me.label101, Me.label102, Me.colorEdit56, Me.label103, Me.colorEdit57, Me.label104, _
-            Me.colorEdit58, Me.label105, Me.colorEdit59, Me.label106, Me.colorEdit60, Me.label107, _
-            Me.groupControl42, Me.label108, Me.textEdit130, Me.label109, Me.textEdit131, Me.label110, _
-            Me.textEdit132, Me.groupControl43, Me.label111, Me.textEdit133, Me.label112, Me.textEdit134, _
-            Me.label113, Me.textEdit135, Me.label114, Me.textEdit136, Me.label115, Me.textEdit137, _
-            Me.label116, Me.textEdit138, Me.groupControl44, Me.spinEdit62, Me.simpleButton57, Me.textEdit139, _
-            Me.Combo1, Me.checkEdit42, Me.label117, Me.label118, Me.spinEdit63, Me.checkEdit43, _
-            Me.checkEdit44, Me.checkEdit45, Me.Lookup2, Me.label119, Me.GetLookUpEdit51, Me.labelControl128, _
-            Me.labelControl129, Me.label120, Me.spinEdit64, Me.textEdit140, Me.simpleButton58, Me.groupControl45, _
-            Me.label121, Me.GetLookUpEdit3, Me.colorEdit61, Me.label122, Me.checkEdit46, Me.colorEdit62, _
-            Me.label123, Me.colorEdit63, Me.label124, Me.spinEdit65, Me.label125, Me.textEdit141, _
-            Me.labelControl130, Me.textEdit142, Me.labelControl131, Me.simpleButton59, Me.textEdit143, Me.spinEdit66, _
-            Me.labelControl133, Me.simpleButton60, Me.textEdit144, Me.groupControl46, Me.spinEdit67, Me.label126, _
-            Me.simpleButton61, Me.textEdit145, Me.spinEdit68, Me.label127, Me.simpleButton62, Me.textEdit146, _
-            Me.spinEdit69, Me.label128, Me.simpleButton63, Me.textEdit147, Me.spinEdit70, Me.label129, _
-            Me.simpleButton64, Me.textEdit148, Me.spinEdit71, Me.label130, Me.simpleButton65, Me.textEdit149, _
-            Me.spinEdit72, Me.label131, Me.simpleButton66, Me.textEdit150, Me.spinEdit73, Me.label132, _
-            Me.simpleButton67, Me.textEdit151, Me.spinEdit74, Me.spinEdit75, Me.label133, Me.simpleButton68, _
-            Me.textEdit152, Me.label134, Me.simpleButton69, Me.textEdit153, Me.label135, Me.textEdit154, _
-            Me.label136, Me.textEdit155, Me.label137, Me.textEdit156, Me.spinEdit76, Me.spinEdit77, _
-            Me.labelControl134, Me.labelControl135, Me.labelControl136, Me.textEdit157, Me.groupControl47, Me.GetFirstLookUpEdit, _
-            Me.labelControl137, Me.GetLookUpEdit78, Me.NameTextBox, Me.NameLabel2, Me.TitleTextBox2, Me.TitleLabel, _
-            Me.DetailsGroup, Me.CountSpinEdit, Me.CountCaptionLabel, Me.EnabledCheckEdit, Me.HistoryGroup, Me.LimitSpinEdit, _
-            Me.LimitCaptionLabel, Me.PathTextBox, Me.PathLabel2, Me.UserTextBox, Me.UserLabel, Me.ThemeLookUp, _
-            Me.ThemeLabel, Me.LanguageLabel, Me.GetSecondLookUpEdit, Me.RegionLabel, Me.ServerSearchLookUp, Me.ServerLabel, _
-            Me.ProfileLookUp, Me.ProfileLabel, Me.SearchTextBox, Me.SearchLabel, Me.FilterTextBox, Me.FilterLabel, _
-            Me.SortLookUp, Me.ReportGroup, Me.ReportTextBox, Me.ReportLabel, Me.ExportTextBox, Me.ExportLabel, _
-            Me.ExportGroup, Me.ImportTextBox, Me.ImportLabel, Me.NoteTextBox, Me.NoteLabel, Me.NotesGroup, _
-            Me.DisplayGroup, Me.NetworkGroup, Me.SecurityGroup, Me.AccessGroup, Me.ColorGroup, Me.TimeoutSpinEdit, _
-            Me.TimeoutCaptionLabel, Me.RetrySpinEdit, Me.RetryCaptionLabel, Me.VisibleCheckEdit, Me.ColorTextBox, Me.ColorLabel, _
-            Me.FontLookUp, Me.FontCaptionLabel, Me.SizeCaptionLabel, Me.SizeLookUp, Me.StyleCaptionLabel, Me.StyleLookUp, _
-            Me.ShowHintCheckEdit, Me.GetThirdLookUpEdit, Me.RegionLookUp, Me.TitleLabel2, Me.NameTextEdit, Me.ActiveCheckEdit, _
-            Me.CodeCaptionLabel, Me.BrowseButton2, Me.CodeTextEdit, Me.QuantitySpinEdit, Me.QuantityLabel, Me.IncrementButton, _
-            Me.DescriptionTextEdit, Me.SupplierTextEdit, Me.SupplierLabel, Me.PriceSpinEdit, Me.PriceLabel, Me.ResetButton2, _
-            Me.ExtraTextEdit, Me.UnitTextEdit, Me.UnitLabel, Me.NoteTextEdit, Me.DetailsLabel, Me.HintLabel2, _
-            Me.StockSpinEdit, Me.ClearButton, Me.ColorTextEdit, Me.WeightSpinEdit, Me.SearchButton, Me.SizeTextEdit, _
-            Me.SizeLabel, Me.WeightLabel, Me.LengthSpinEdit, Me.ApplyButton2, Me.ExtraTextEdit2, Me.HeightSpinEdit, _
-            Me.CancelButton, Me.ModelTextEdit, Me.RefreshButton, Me.ModelLabel, Me.CommentTextEdit, Me.ExportButton, _
-            Me.CommentLabel, Me.GetFourthLookUpEdit, Me.GroupLabel, Me.ProviderTextEdit, Me.ProviderLabel, Me.StatusLookUp, _
-            Me.StatusLabel, Me.PrintButton, Me.LocationTextEdit, Me.LocationLabel, Me.TagTextEdit, Me.TagLabel, _
-            Me.BatchTextEdit, Me.BatchLabel, Me.DeleteButton, Me.ExtraTextEdit3, Me.label8, Me.lookUpEdit8, _
-            Me.groupControl11, Me.labelControl17, Me.textEdit12, Me.labelControl18, Me.textEdit13, Me.labelControl19, _
-            Me.textEdit14, Me.labelControl20, Me.textEdit15, Me.groupControl12, Me.spinEdit5, Me.label9, _
-            Me.textEdit16, Me.labelControl21, Me.textEdit17, Me.labelControl22, Me.groupControl13, Me.spinEdit6, _
-            Me.label10, Me.textEdit18, Me.labelControl23, Me.textEdit19, Me.labelControl24, Me.groupControl14, _
-            Me.spinEdit7, Me.label11, Me.textEdit20, Me.labelControl25, Me.textEdit21, Me.labelControl26, _
-            Me.groupControl15, Me.colorEdit1, Me.label12, Me.colorEdit2, Me.label13, Me.checkEdit4, _
-            Me.colorEdit3, Me.label14, Me.checkEdit5, Me.checkEdit6, Me.checkEdit7, Me.colorEdit4, _
-            Me.label15, Me.colorEdit5, Me.label16, Me.colorEdit6, Me.label17, Me.colorEdit7, _
-            Me.label18, Me.colorEdit8, Me.label19, Me.colorEdit9, Me.label20, Me.colorEdit10, _
-            Me.label21, Me.colorEdit11, Me.label22, Me.colorEdit12, Me.label23, Me.checkEdit8, _
-            Me.colorEdit13, Me.label24, Me.colorEdit14, Me.label25, Me.colorEdit15, Me.label26, _
-            Me.simpleButton1, Me.simpleButton2, Me.simpleButton3, Me.simpleButton4, Me.simpleButton5, Me.labelControl27, _
-            Me.lookUpEdit9, Me.labelControl28, Me.GetLookUpEdit80, Me.labelControl29, Me.GetLookUpEdit82, Me._groupControl16, _
-            Me._label27, Me._label28, Me._label29, Me._label30, Me._label31, Me._label32, _
-            Me._label33, Me.txtQtyUnit, Me._textEdit22, Me._labelControl30, Me._label35, Me.GetFifthLookUpEdit, _
-            Me.txtAliasDisplay, Me._labelControl31, Me.txtAliasItmcode, Me.LabelControl118, Me.txtPriceSaleMin, Me.LabelControl113, _
-            Me.txtPriceSaleMax, Me.LabelControl114, Me.txtPriceBuyDF, Me._labelControl35, Me.txtPriceBuyCT, Me._labelControl36, _
-            Me.txtPricePV, Me.LabelControl117, Me.txtPriceCTML, Me.LabelControl116, Me.txtPriceDF, Me.LabelControl115, _
-            Me._textEdit32, Me.LabelControl120, Me.txtPriceAgency, Me.LabelControl121, Me.txtPriceNPP, Me.LabelControl122, _
-            Me.txtPriceHotNPP, Me._labelControl43, Me.txtPriceLevel1, Me._labelControl44, Me.txtPriceLevel2, Me.LabelControl125, _
-            Me.txtPriceLevel3, Me.LabelControl126, Me.gcAdShop, Me._colorEdit16, Me.lblBackgroundColor, Me._colorEdit17, _
-            Me.lblTextColor, Me._colorEdit18, Me._label38, Me.chkHideOnWebsite, Me.spnPercentDisCountCT, Me.lblPriceCT, _
-            Me.lblPriceCTCurrency, Me.LabelControl124, Me._textEdit40, Me.LabelControl127, Me.btnPriceNPP, Me.chkIsNotDiscount, _
-            Me.txtPriceFinal, Me._labelControl49, Me._textEdit42, Me._labelControl50, Me.gcAliasUnit, Me._label40, _
-            Me.GetSixthLookUpEdit, Me.lblUom, Me.GetLookUp1, Me.lblItmGrpCode, Me.Lookup1, Me.lblItmCategory, _
-            Me.GetLookUp3, Me.lblItmType, Me.GetLookUp2, Me._simpleButton7, Me.txtSkuAlias, Me.lblSkuAlias, _
-            Me.btnAddAliasItem, Me.txtBarcodeAlias, Me.btnorderProductAlias, Me.onglet_dash, Me.onglet_dash_txt, Me.simpleButton10, _
-            Me.onglet_dashtxt4, Me.onglet_dashtxt3, Me.onglet_dashtxt2, Me.onglet_dashtxt1, Me.onglet_dash_lab, Me.simpleButton13, _
-            Me.textEdit49, Me.simpleButton14, Me.textEdit50, Me.simpleButton15, Me.textEdit51, Me.label45, _
-            Me.CompareThemeLookUp, Me.simpleButton16, Me.textEdit52, Me.appli, Me.groupControl19, Me.labelControl53, _
-            Me.simpleButton17, Me.textEdit53, Me.bestwebvendu, Me.simpleButton18, Me.textEdit54, Me.labelControl55, _
-            Me.simpleButton19, Me.textEdit55, Me.labelControl56, Me.simpleButton20, Me.textEdit56, Me.labelControl57, _
-            Me.simpleButton21, Me.textEdit57, Me.labelControl58, Me.simpleButton22, Me.textEdit58, Me.labelControl59, _
-            Me.simpleButton23, Me.textEdit59, Me.labelControl60, Me.simpleButton24, Me.textEdit60, Me.labelControl61, _
-            Me.simpleButton25, Me.textEdit61, Me.labelControl62, Me.simpleButton26, Me.textEdit62, Me.label46, _
-            Me.simpleButton27, Me.textEdit63, Me.labelControl63, Me.simpleButton28, Me.textEdit64, Me.labelControl64, _
-            Me.simpleButton29, Me.textEdit65, Me.label47, Me.simpleButton30, Me.textEdit66, Me.labelControl65, _
-            Me.simpleButton31, Me.textEdit67, Me._simpleButton32, Me._textEdit68, Me._label48, Me._simpleButton33, _
-            Me._textEdit69, Me._label49, Me._groupControl20, Me._labelControl66, Me._textEdit70, Me._textEdit71, _
-            Me._labelControl67, Me._groupControl21, Me._groupControl22, Me._label50, Me._checkEdit11, Me.OptionLookUpEdit1, _
-            Me._labelControl68, Me._groupControl23, Me._colorEdit19, Me._label51, Me._checkEdit12, Me._colorEdit20, _
-            Me._label52, Me._textEdit72, Me._labelControl69, Me._labelControl70, Me._simpleButton34, Me._textEdit73, _
-            Me._simpleButton35, Me._textEdit74, Me._label53, Me._labelControl71, Me._simpleButton36, Me._textEdit75, _
-            Me._labelControl72, Me._simpleButton37, Me._textEdit76, Me._groupControl24, Me._checkEdit13, Me._textEdit77, _
-            Me._simpleButton38, Me._labelControl73, Me._simpleButton39, Me._groupControl25, Me._label54, Me.OptionLookUpEdit2, _
-            Me._colorEdit21, Me._label55, Me._colorEdit22, Me._label56, Me._colorEdit23, Me._label57, _
-            Me._checkEdit14, Me._spinEdit9, Me._label58, Me._textEdit78, Me._labelControl74, Me._textEdit79, _
-            Me._labelControl75, Me._checkEdit15, Me._checkEdit16, Me._labelControl76, Me._checkEdit17, Me._simpleButton40, _
-            Me._textEdit80, Me._labelControl77, Me._simpleButton41, Me._groupControl26, Me._label59, Me.OptionLookUpEdit3, _
-            Me._colorEdit24, Me._label60, Me._colorEdit25, Me._label61, Me.CE_BarkodTamamenYapistirIsareti, Me.ChEd_BarkodTamamenYapistirIsareti, _
-            Me.SE_BarkodTamamenYapistirIsareti, Me.TE_BarkodTamamenYapistirIsaretinden_Sonra, Me.LabelControl103, Me.textEdit82, Me.LabelControl102, Me.SimpleButton11, _
-            Me.TE_BarkodTamamenYapisma, Me.ChEd_BarkodTamamenYapisma, Me.checkEdit20, Me.TE_RastgelePart, Me.LabelControl139, Me.TE_TUMU_Part, _
-            Me.LabelControl132, Me.simpleButton43, Me.PnlControl7, Me.L_Renk_Secildi, Me.LookupEdit5, Me.colorEdit27, _
-            Me.label66, Me.colorEdit28, Me.label67, Me.colorEdit29, Me.label68, Me.checkEdit21, _
-            Me.spinEdit11, Me.label69, Me.textEdit86, Me.labelControl82, Me.textEdit87, Me.labelControl83, _
-            Me.simpleButton44, Me.TE_RenkListesi_RenkNoKodu, Me.labelControl84, Me.groupControl28, Me.textEdit89, Me.TE_RenkListesi_ListedeGorunecekRenk, _
-            Me.LabelControl51, Me.labelControl87, Me.simpleButton45, Me.textEdit91, Me.textEdit92, Me.labelControl88, _
-            Me.groupControl29, Me.textEdit93, Me.textEdit94, Me.labelControl89, Me.labelControl90, Me.label70, _
-            Me.OptionLookUpEdit4, Me.checkEdit22, Me.groupControl30, Me.lookUpEdit24, Me.labelControl91, Me.labelControl92, _
-            Me.lookUpEdit25, Me.simpleButton46, Me.textEdit95, Me.labelControl93, Me.simpleButton47, Me.groupControl31, _
-            Me.label71, Me.lookUpEdit26, Me.colorEdit30, Me.label72, Me.colorEdit31, Me.label73, _
-            Me.colorEdit32, Me.label74, Me.checkEdit23, Me.spinEdit12, Me.label75, Me.textEdit96, _
-            Me.labelControl94, Me.textEdit97, Me.labelControl95, Me.spinEdit13, Me.spinEdit14, Me.spinEdit15, _
-            Me.spinEdit16, Me.spinEdit17, Me.spinEdit18, Me.spinEdit19, Me.spinEdit20, Me.spinEdit21, _
-            Me.spinEdit22, Me.spinEdit23, Me.spinEdit24, Me.spinEdit25, Me.spinEdit26, Me.labelControl96, _
-            Me.spinEdit27, Me.spinEdit28, Me.spinEdit29, Me.spinEdit30, Me.spinEdit31, Me.spinEdit32, _
-            Me.spinEdit33, Me.spinEdit34, Me.spinEdit35, Me.spinEdit36, Me.spinEdit37, Me.spinEdit38, _
-            Me.spinEdit39, Me.spinEdit40, Me.spinEdit41, Me.spinEdit42, Me.spinEdit43, Me.checkEdit24, _
-            Me.checkEdit25, Me.checkEdit26, Me.checkEdit27, Me.checkEdit28, Me.checkEdit29, Me.checkEdit30, _
-            Me.checkEdit31, Me.checkEdit32, Me.spinEdit44, Me.labelControl97, Me.simpleButton48, Me.textEdit98, _
-            Me.textEdit99, Me.labelControl98, Me.textEdit100, Me.labelControl99, Me.label76, Me.lookUpEdit51, _
-            Me.spinEdit45, Me.label77, Me.spinEdit46, Me.label78, Me.checkEdit33, Me.checkEdit34, _
-            Me.groupControl32, Me.labelControl100, Me.labelControl101, Me.spinEdit47, Me.spinEdit48, Me.label79, _
-            Me.textEdit101, Me.checkEdit35, Me.checkEdit36, Me.spinEdit49, Me.simpleButton49, Me.textEdit102, _
-            Me.spinEdit50, Me.label80, Me.groupControl33, Me.textEdit103, Me.textEdit104, Me.labelControl104, _
-            Me.colorEdit33, Me.label81, Me.checkEdit37, Me.spinEdit51, Me.label82, Me.textEdit105, _
-            Me.labelControl105, Me.groupControl34, Me.TitleTextBox, Me.SubtitleTextBox, Me.TitleLabel3, Me.SubtitleLabel, _
-            Me.FirstActionButton, Me.PrimaryGroup, Me.PrimaryColorPicker, Me.PrimaryColorLabel, Me.SecondaryColorPicker, Me.SecondaryColorLabel, _
-            Me.AccentColorPicker, Me.AccentColorLabel, Me.EnableCheckBox, Me.WidthSpinner, Me.WidthLabel, Me.NameInputTextBox, _
-            Me.NameLabel, Me.PathLabel, Me.BrowseButton, Me.SecondaryGroup, Me.HeaderColorPicker, Me.HeaderColorLabel, _
-            Me.FooterColorPicker, Me.FooterColorLabel, Me.BorderColorPicker, Me.BorderColorLabel, Me.ShowBorderCheckBox, Me.BorderWidthSpinner, _
-            Me.BorderWidthLabel, Me.UrlTextBox, Me.UrlLabel, Me.PortTextBox, Me.PortLabel, Me.UseSslCheckBox, _
-            Me.UseSslLabel, Me.SaveButton, Me.TimeoutTextBox, Me.ResetButton, Me.AdvancedGroup, Me.ShadowColorPicker, _
-            Me.ShadowColorLabel, Me.GlowColorPicker, Me.GlowColorLabel, Me.OutlineColorPicker, Me.OutlineColorLabel, Me.ShowShadowCheckBox, _
-            Me.ShadowOffsetSpinner, Me.ShadowOffsetLabel, Me.LabelTextBox, Me.LabelTextLabel, Me.ValueTextBox, Me.ValueLabel, _
-            Me.TooltipTextBox, Me.HintTextBox, Me.HintLabel, Me.TooltipLabel, Me.CaptionTextBox, Me.CaptionLabel, _
-            Me.DescriptionTextBox, Me.CaptionTextLabel, Me.ExtrasGroup, Me.ThemeComboBox, Me.ThemeLabel2, Me.ApplyButton, _
-            Me.MaxLengthTextBox, Me.MaxLengthLabel, Me.FooterGroup, Me.LocaleTextBox, Me.LocaleLabel, Me.MinValueTextBox, _
-            Me.MinValueLabel, Me.ConfirmGroup, Me.ConfirmLabel, Me.RetryCountSpinner, Me.RetryDelayTextBox, Me.RetryDelayLabel, _
-            Me.ProxyTextBox, Me.ProxyLabel, Me.CloseButton, Me.HelpButton, Me._textEdit1, Me._labelControl1, _
-            Me._textEdit2, Me._labelControl2, Me._groupControl1, Me._spinEdit1, Me._label1, Me._checkEdit1, _
-            Me._groupControl2, Me._spinEdit2, Me._label2, Me._textEdit3, Me._labelControl3, Me._textEdit4, _
-            Me._labelControl4, Me._lookUpEdit1, Me._labelControl5, Me._labelControl6, Me._lookUpEdit2, Me._labelControl7, _
-            Me._searchLookUpEdit1, Me._labelControl8, Me._lookUpEdit3, Me._labelControl9, Me._textEdit5, Me._labelControl10, _
-            Me._textEdit6, Me._labelControl11, Me._lookUpEdit4, Me._groupControl3, Me._textEdit7, Me._labelControl12, _
-            Me._textEdit8, Me._labelControl13, Me._groupControl4, Me._textEdit9, Me._labelControl14, Me._textEdit10, _
-            Me._labelControl15, Me._groupControl5, Me._groupControl6, Me._groupControl7, Me._groupControl8, Me._groupControl9, _
-            Me._groupControl10, Me._spinEdit3, Me._label3, Me._spinEdit4, Me._label4, Me._checkEdit2, _
-            Me._textEdit11, Me._labelControl16, Me._label5, Me._label6, Me._lookUpEdit6, Me._label7, _
-            Me._lookUpEdit7, Me._checkEdit3, Me._label34, Me._textEdit23, Me._textEdit24, Me._labelControl32, _
-            Me._textEdit25, Me._labelControl33, Me._textEdit26, Me._labelControl34, Me._textEdit27, Me._textEdit28, _
-            Me._textEdit29, Me._labelControl37, Me._textEdit30, Me._labelControl38, Me._textEdit31, Me._labelControl39, _
-            Me._labelControl40, Me._textEdit33, Me._labelControl41, Me._textEdit34, Me._labelControl42, Me._textEdit35, _
-            Me._textEdit36, Me._textEdit37, Me._labelControl45, Me._textEdit38, Me._labelControl46, Me._groupControl17, _
-            Me._label36, Me._label37, Me._checkEdit9, Me._spinEdit8, Me._label39, Me._textEdit39, _
-            Me._labelControl47, Me._labelControl48, Me._simpleButton6, Me._checkEdit10, Me._textEdit41, Me._groupControl18, _
-            Me._lookUpEdit13, Me._label41, Me._lookUpEdit14, Me._label42, Me._lookUpEdit15, Me._label43, _
-            Me._lookUpEdit16, Me._label44, Me._lookUpEdit17, Me._textEdit43, Me._simpleButton8, Me._textEdit44, _
-            Me._label62, Me._label63, Me._label64, Me._labelControl85, Me._textEdit106, Me._simpleButton50, _
-            Me._groupControl36, Me._colorEdit37, Me._label87, Me._colorEdit38, Me._label88, Me._colorEdit39, _
-            Me._label89, Me._spinEdit53, Me._label90, Me._textEdit110, Me._labelControl110, Me._textEdit111, _
-            Me._labelControl111, Me._checkEdit40, Me._label91, Me._simpleButton52, Me._textEdit112, Me._simpleButton53, _
-            Me._groupControl37, Me._colorEdit40, Me._label92, Me._colorEdit41, Me._label93, Me._colorEdit42, _
-            Me._label94, Me._checkEdit41, Me._spinEdit54, Me._label95, Me._textEdit113, Me._labelControl112, _
-            Me._textEdit114, Me._textEdit115, Me._textEdit116, Me._textEdit117, Me._textEdit118, Me._groupControl38, _
-            Me._comboBoxEdit1, Me._simpleButton54, Me._textEdit119, Me._labelControl119, Me._groupControl39, Me._spinEdit55, _
-            Me._textEdit122, Me._labelControl140, Me._labelControl143, Me._groupControl48, Me.ItemsGrid, Me.HistoryGrid, _
-            Me._gridControl1, Me._gridControl2, Me.MainTabControl, Me._tabControl})
+        layout.AutoScroll = True
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.NameTextBox, Me.TitleTextBox2, Me.ItemsGrid, Me.CountSpinEdit, Me.EnabledCheckEdit, Me.HistoryGrid,
+            Me.LimitSpinEdit, Me.UserTextBox, Me.ThemeLookUp, Me.ServerSearchLookUp, Me.ProfileLookUp, Me.SearchTextBox,
+            Me.FilterTextBox, Me.SortLookUp, Me.ReportTextBox, Me.ImportTextBox, Me.NoteTextBox, Me.TimeoutSpinEdit,
+            Me.RetrySpinEdit, Me.VisibleCheckEdit, Me.ColorTextBox, Me.FontLookUp, Me.SizeLookUp, Me.StyleLookUp,
+            Me.ShowHintCheckEdit, Me.RegionLookUp, Me.NameTextEdit, Me.ActiveCheckEdit, Me.CodeTextEdit, Me.QuantitySpinEdit,
+            Me.DescriptionTextEdit, Me.SupplierTextEdit, Me.UnitTextEdit, Me.NoteTextEdit, Me.StockSpinEdit, Me.ColorTextEdit,
+            Me.WeightSpinEdit, Me.SizeTextEdit, Me.LengthSpinEdit, Me.HeightSpinEdit, Me.ModelTextEdit, Me.RefreshButton,
+            Me.CommentTextEdit, Me.ProviderTextEdit, Me.StatusLookUp, Me.LocationTextEdit, Me.TagTextEdit, Me.BatchTextEdit,
+            Me.TitleTextBox, Me.SubtitleTextBox, Me.PrimaryColorPicker, Me.AccentColorPicker, Me.EnableCheckBox, Me.WidthSpinner,
+            Me.HeaderColorPicker, Me.FooterColorPicker, Me.BorderColorPicker, Me.ShowBorderCheckBox, Me.UrlTextBox, Me.PortTextBox,
+            Me.UseSslCheckBox, Me.TimeoutTextBox, Me.ShadowColorPicker, Me.GlowColorPicker, Me.OutlineColorPicker, Me.ShowShadowCheckBox,
+            Me.ShadowOffsetSpinner, Me.LabelTextBox, Me.ValueTextBox, Me.TooltipTextBox, Me.HintTextBox, Me.ThemeComboBox,
+            Me.MaxLengthTextBox, Me.LocaleTextBox, Me.MinValueTextBox, Me.RetryCountSpinner, Me.RetryDelayTextBox, Me._lookUpEdit5,
+            Me._lookUpEdit8, Me._textEdit12, Me._textEdit13, Me._textEdit14, Me._textEdit15, Me._textEdit16,
+            Me._textEdit17, Me._textEdit18, Me._textEdit19, Me._textEdit20, Me._textEdit21, Me._checkEdit4,
+            Me._checkEdit5, Me._checkEdit6, Me._checkEdit7, Me._checkEdit8, Me._lookUpEdit9})
+        layout.Controls.AddRange(New System.Windows.Forms.Control() {Me.OptionTextEdit1, Me.GetTwentyFirstTextEdit, Me.OptionTextEdit2, Me._lookUpEdit7, Me._lookUpEdit1, Me._lookUpEdit2,
+            Me.GetLookUpEdit78, Me.GetLookUpEdit80, Me.GetLookUpEdit82, Me.GetSecondCheckEdit, Me._checkEdit12, Me.GetTextEdit6,
+            Me.GetTextEdit12, Me.OptionTextEdit3, Me.GetTextEdit8, Me.OptionTextEdit4, Me.lookUpEdit51, Me.GetLookUpEdit3,
+            Me.GetFirstLookUpEdit, Me._lookUpEdit4, Me._colorEdit52, Me.OptionColorEdit1, Me._colorEdit54, Me._checkEdit44,
+            Me.GetTextEdit18, Me.GetTextEdit16, Me.GetSpinEdit142, Me._colorEdit58, Me._colorEdit62, Me._colorEdit60,
+            Me._checkEdit45, Me._textEdit25, Me.OptionTextEdit5, Me._spinEdit21, Me._colorEdit46, Me.OptionColorEdit2,
+            Me._colorEdit48, Me._checkEdit43, Me._textEdit33, Me.OptionTextEdit6, Me.GetSpinEdit292, Me._colorEdit41,
+            Me._colorEdit36, Me._colorEdit38, Me.GetCheckEdit402, Me.GetFirstTextEdit, Me.OptionTextEdit7, Me.GetColorEdit65,
+            Me.GetColorEdit69, Me.OptionColorEdit3, Me.GetCheckEdit64, Me._textEdit76, Me._textEdit74, Me._spinEdit81,
+            Me.GetColorEdit78, Me.GetCheckEdit80, Me.OptionTextEdit9, Me.OptionTextEdit10, Me.OptionSpinEdit1, Me.OptionColorEdit4,
+            Me.OptionColorEdit5, Me.OptionColorEdit6, Me.OptionTextEdit11, Me.GetFifthTextEdit, Me.GetFourthTextEdit, Me.GetThirdTextEdit,
+            Me.GetSecondTextEdit, Me.GetTwelfthTextEdit, Me.GetEleventhTextEdit, Me.OptionTextEdit12, Me.OptionTextEdit13, Me.GetEighthTextEdit,
+            Me.OptionTextEdit14, Me.OptionTextEdit15, Me.OptionTextEdit16, Me.OptionTextEdit17, Me.OptionTextEdit18, Me.GetFourteenthTextEdit,
+            Me.GetThirteenthTextEdit, Me.OptionTextEdit19, Me.OptionTextEdit20, Me.OptionTextEdit21, Me._checkEdit41, Me.OptionTextEdit22,
+            Me.OptionTextEdit23, Me._spinEdit14, Me._spinEdit13, Me._spinEdit12, Me.OptionSpinEdit2, Me.OptionSpinEdit3,
+            Me._spinEdit9, Me._spinEdit8, Me._spinEdit7, Me._spinEdit6, Me._spinEdit5, Me._spinEdit4,
+            Me._spinEdit3, Me._spinEdit2, Me.OptionSpinEdit4, Me.GetSpin11, Me.GetSpin10, Me._spinEdit16,
+            Me.GetSpin9, Me.GetSpin8, Me.GetSpin7, Me.GetSpin6, Me.OptionSpinEdit5, Me.GetSpin4,
+            Me.GetSpin3, Me._spinEdit32, Me._spinEdit31, Me._spinEdit30, Me._spinEdit29, Me._spinEdit28,
+            Me._spinEdit27, Me._spinEdit26, Me._spinEdit25, Me._spinEdit24, Me.OptionSpinEdit6, Me._spinEdit22,
+            Me.OptionSpinEdit7, Me._spinEdit20, Me._spinEdit19, Me.OptionSpinEdit8, Me._spinEdit17, Me.OptionSpinEdit9,
+            Me._spinEdit67, Me.GetSpin2, Me.GetNineteenthTextEdit, Me.GetEighteenthTextEdit, Me.GetFirstSpinEdit, Me.GetFirstColorEdit,
+            Me.OptionColorEdit7, Me.GetSecondColorEdit, Me.GetFirstCheckEdit, Me.GetSecondLookUpEdit, Me.GetThirdLookUpEdit, Me.GetFifthLookUpEdit,
+            Me.GetFourthLookUpEdit, Me.GetSixthLookUpEdit, Me.LookUpGetter30, Me.GetTwentySecondTextEdit, Me._textEdit8, Me.TextBoxGetter34,
+            Me.GetTwentyThirdTextEdit, Me.TextBoxGetter26, Me.TextBoxGetter22, Me.TextBoxGetter18, Me.TextBoxGetter14, Me.TextBoxGetter10,
+            Me.TextBoxGetter6, Me.TextBoxGetter2, Me.TextBoxGetter104, Me.GetText13, Me.GetText12, Me._textEdit10,
+            Me.GetText10, Me.GetText9, Me.GetText8, Me.GetText7, Me.GetText6, Me._textEdit3,
+            Me.TextBoxGetter98, Me.TextBoxGetter92, Me.TextBoxGetter86, Me.TextBoxGetter80, Me.TextBoxGetter74, Me.TextBoxGetter68,
+            Me.TextBoxGetter62, Me.TextBoxGetter56, Me.TextBoxGetter50, Me.TextBoxGetter44, Me.TextBoxGetter116, Me.TextBoxGetter110,
+            Me._textEdit45, Me.TextBoxGetter122, Me.TextBoxGetter128, Me._textEdit1, Me._textEdit2, Me._textEdit7,
+            Me._textEdit9, Me.GetText11, Me._textEdit70, Me._textEdit4, Me.OptionLookUpEdit5, Me.OptionTextEdit24,
+            Me._checkEdit1, Me.Text17, Me._checkEdit2, Me.OptionColorEdit8, Me.OptionColorEdit9, Me._textEdit5,
+            Me._textEdit6, Me._checkEdit3, Me.GetCheckEdit57, Me._lookUpEdit3, Me.GetCheckEdit56, Me.OptionTextEdit25,
+            Me.OptionTextEdit26, Me._textEdit48, Me._textEdit46, Me._spinEdit54, Me.OptionSpinEdit10, Me.OptionTextEdit27,
+            Me.OptionTextEdit28, Me.OptionSpinEdit11, Me.OptionColorEdit10, Me.OptionColorEdit11, Me.OptionColorEdit12, Me._checkEdit9,
+            Me._textEdit11, Me.OptionTextEdit29, Me.OptionTextEdit30, Me._checkEdit10, Me.OptionTextEdit31, Me.OptionTextEdit32,
+            Me.OptionSpinEdit12, Me.OptionColorEdit13, Me.OptionColorEdit14, Me.OptionColorEdit15, Me._checkEdit11, Me._lookUpEdit6,
+            Me.OptionTextEdit33, Me.OptionTextEdit34, Me.OptionSpinEdit13, Me.OptionColorEdit16, Me.OptionColorEdit17, Me.OptionColorEdit18,
+            Me._checkEdit13, Me.GetCheckEdit66, Me._checkEdit14, Me._checkEdit35, Me._checkEdit33, Me._checkEdit34,
+            Me._checkEdit40, Me._checkEdit39, Me._checkEdit38, Me._checkEdit37, Me._spinEdit61, Me.OptionSpinEdit14,
+            Me.GetSpin12, Me.GetSpin13, Me.GetCheckEdit65, Me._spinEdit71, Me.OptionTextEdit35, Me.OptionTextEdit36,
+            Me.OptionColorEdit19, Me.OptionSpinEdit15, Me.Color18, Me.Color17, Me.Color16, Me.Color15,
+            Me.Color3, Me.Color14, Me.OptionColorEdit20, Me.Color12, Me.Color11, Me.Color10,
+            Me.Color2, Me.Color9, Me.Color8, Me.Color7, Me.Color6, Me.Color5,
+            Me.Color1, Me.Color4, Me.Spin6, Me.OptionSpinEdit16, Me.Spin4, Me.Spin3,
+            Me.Spin1, Me.Spin2, Me.OptionTextEdit37, Me.Text9, Me.Text8, Me.Text15,
+            Me.Text14, Me.Text13, Me.Text12, Me.Text10, Me.GetText16, Me.GetText15,
+            Me.GetText14, Me.Text6, Me.Text5, Me._textEdit22, Me._textEdit23, Me._textEdit24,
+            Me.Text1, Me.Text16, Me.Combo1, Me.Spin7, Me.Check1, Me.Spin8,
+            Me.Check3, Me.Check2, Me.Check4, Me.Lookup1, Me.Lookup2, Me.Spin9,
+            Me.OptionTextEdit43, Me.GetText1, Me.OptionSpinEdit17, Me.GetColor1, Me.GetColor3, Me.GetColor2,
+            Me.GetCheck1, Me.GetText17, Me.GetLookUp3, Me.GetLookUp2, Me.GetLookUp1, Me.CompareThemeLookUp,
+            Me.ExtraLookUpEdit, Me.FifteenthPathTextEdit, Me.FirstPathTextEdit, Me.FirstStatusLookUp, Me.FourthPathTextEdit, Me.GetFirstLabel,
+            Me._labelControl79, Me._labelControl81, Me.GetSecondLabel, Me.ModeLookUpEdit, Me.SecondPathTextEdit, Me.SecondStatusLookUp,
+            Me.StyleEdit1, Me.StyleEdit2, Me.TenthPathTextEdit, Me.ThirteenthPathTextEdit, Me.TypeLookUpEdit})
         Me.Controls.Add(layout)
+        Me.TopDock.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BarManager1.DockControls.Add(Me.TopDock)
         Me.Controls.Add(Me.TopDock)
+        Me.BottomDock.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BarManager1.DockControls.Add(Me.BottomDock)
         Me.Controls.Add(Me.BottomDock)
+        Me.LeftDock.Dock = System.Windows.Forms.DockStyle.Left
+        Me.BarManager1.DockControls.Add(Me.LeftDock)
         Me.Controls.Add(Me.LeftDock)
+        Me.RightDock.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BarManager1.DockControls.Add(Me.RightDock)
         Me.Controls.Add(Me.RightDock)
-        Me.Controls.Add(Me._barDockTop)
-        Me.Controls.Add(Me._barDockBottom)
-        Me.Controls.Add(Me._barDockLeft)
-        Me.Controls.Add(Me._barDockRight)
-        Me.Name = "SettingsForm2"
-        Me.ResumeLayout(False)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        ' The export, reload and close handlers have no Handles clause: the bar items call them.
+        Me.MainBar = New DevExpress.XtraBars.Bar()
+        Me.SaveButtonItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.SaveButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.CancelButtonItem = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.MainBar})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButtonItem, Me.SaveButtonItem2, Me.CancelButtonItem})
+        Me.MainBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.SaveButtonItem, Me.SaveButtonItem2, Me.CancelButtonItem})
+        AddHandler Me.SaveButtonItem.ItemClick, AddressOf HandleItemClick
+        AddHandler Me.SaveButtonItem2.ItemClick, AddressOf HandleItemClick2
+        AddHandler Me.CancelButtonItem.ItemClick, AddressOf CloseMenuItemClick
+        AddHandler Me.RefreshButton.Click, AddressOf ExecuteCommandClick
+        Me.BarManager1.Form = Me
     End Sub
 End Class

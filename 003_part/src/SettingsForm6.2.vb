@@ -20,35 +20,35 @@ Partial Public NotInheritable Class SettingsForm6
 
             ' The composed source text is stored in Tag and read back from there, so Tag always
             ' matches what the lookup was bound with.
-            LookUpEdit5.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit5, CStr(LookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit5.Tag = CallerVerifier.GetString2(-1144281851) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144281412), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit5, CStr(_lookUpEdit5.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit6.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit6, CStr(LookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit6.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit6, CStr(_lookUpEdit6.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit7.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit7, CStr(LookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit7.Tag = CallerVerifier.GetString2(-1143589862) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144490384), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit7, CStr(_lookUpEdit7.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit8.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(LookUpEdit8, CStr(LookUpEdit8.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit8.Tag = CallerVerifier.GetString2(-1142094736) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144903591), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit8, CStr(_lookUpEdit8.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
             SortLookup.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)
             GridHelper.BindLookUpFromFile(SortLookup, CStr(SortLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144342076), String.Empty, False, 12)
 
-            GetLookUpEdit1.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit1, CStr(GetLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
+            _lookUpEdit1.Tag = CallerVerifier.GetString2(-1144341348) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341465), String.Empty, False) & CallerVerifier.GetString2(-1144341454)
+            GridHelper.BindLookUpFromFile(_lookUpEdit1, CStr(_lookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144149968), String.Empty, False, 12)
 
-            GetLookUpEdit2.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144164754)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431475)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431466)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1142430981)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431026)) & CallerVerifier.GetString2(-1144185672)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit2, CStr(GetLookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            _lookUpEdit2.Tag = CallerVerifier.GetString2(-1144310755) & TranslationModule.Translate(CallerVerifier.GetString2(-1144164754)) & CallerVerifier.GetString2(-1143353850) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431475)) & CallerVerifier.GetString2(-1144310401) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431466)) & CallerVerifier.GetString2(-1144310472) & TranslationModule.Translate(CallerVerifier.GetString2(-1142430981)) & CallerVerifier.GetString2(-1144310041) & TranslationModule.Translate(CallerVerifier.GetString2(-1142431026)) & CallerVerifier.GetString2(-1144185672)
+            GridHelper.BindLookUpFromFile(_lookUpEdit2, CStr(_lookUpEdit2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
-            GetLookUpEdit4.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit4, CStr(GetLookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit4.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit4, CStr(_lookUpEdit4.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            GetLookUpEdit3.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
-            GridHelper.BindLookUpFromFile(GetLookUpEdit3, CStr(GetLookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
+            _lookUpEdit3.Tag = CallerVerifier.GetString2(-1142094341) & DataAccess.ExportFolderName & CallerVerifier.GetString2(-1144118488) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
+            GridHelper.BindLookUpFromFile(_lookUpEdit3, CStr(_lookUpEdit3.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            GetSearchLookUpEdit1.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
-            GridHelper.BindSearchLookUpFromDatabase(GetSearchLookUpEdit1, GetSearchLookUpEdit1.Properties.View, CStr(GetSearchLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
+            _searchLookUpEdit1.Tag = CallerVerifier.GetString2(-1144214797) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144214960), CallerVerifier.GetString2(-1144243326), False) & CallerVerifier.GetString2(-1144215006)
+            GridHelper.BindSearchLookUpFromDatabase(_searchLookUpEdit1, _searchLookUpEdit1.Properties.View, CStr(_searchLookUpEdit1.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144046671), String.Empty, True, True)
 
             GetLookUp2.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             GridHelper.BindLookUpFromFile(GetLookUp2, CStr(GetLookUp2.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
@@ -65,8 +65,8 @@ Partial Public NotInheritable Class SettingsForm6
             ModeLookup.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             GridHelper.BindLookUpFromFile(ModeLookup, CStr(ModeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
 
-            LookUpEdit9.Tag = CallerVerifier.GetString2(-1142428469) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
-            GridHelper.BindLookUpFromFile(LookUpEdit9, CStr(LookUpEdit9.Tag), CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
+            _lookUpEdit9.Tag = CallerVerifier.GetString2(-1142428469) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
+            GridHelper.BindLookUpFromFile(_lookUpEdit9, CStr(_lookUpEdit9.Tag), CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
 
             LookupChoice01.Tag = CallerVerifier.GetString2(-1144245501) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144246381), String.Empty, False) & CallerVerifier.GetString2(-1144245108)
             GridHelper.BindLookUpFromFile(LookupChoice01, CStr(LookupChoice01.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144242360), String.Empty, False, 12)
@@ -74,14 +74,14 @@ Partial Public NotInheritable Class SettingsForm6
             LookupChoice02.Tag = CallerVerifier.GetString2(-1144244239) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1143998369), CallerVerifier.GetString2(-1144244396), True) & CallerVerifier.GetString2(-1144244421)
             GridHelper.BindLookUpFromFile(LookupChoice02, CStr(LookupChoice02.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144099950), CallerVerifier.GetString2(-1144242420), False, 12)
 
-            LoadStoredValues()
+            LoadSettings()
 
             PopulateSkinNames()
 
             FillBarItemCaptions()
 
         Catch ex As Exception
-            ' One failure here skips every later binding, LoadStoredValues, the skin list and the
+            ' One failure here skips every later binding, LoadSettings, the skin list and the
             ' bar captions for this load.
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class SettingsForm6
             ToggleCustomFields(Nothing, Nothing)
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142428582)) & DataAccess.RegistryPath
             ' The title is set first, so it is already in place when the form is translated.
-            TranslationModule.TranslateForm(Me, BarManager1, Nothing)
+            TranslationModule.TranslateForm(Me, _barManager1, Nothing)
         End Try
     End Sub
 
@@ -133,9 +133,9 @@ Partial Public NotInheritable Class SettingsForm6
 
             ' The view's columns are looked up by name only after binding, so the data source must
             ' be set first.
-            gridControl1.DataSource = dt
-            GridView1.Columns(CallerVerifier.GetString2(-1144325792)).Width = 200
-            GridView1.Columns(CallerVerifier.GetString2(-1144325805)).Width = 200
+            GetGrid1.DataSource = dt
+            _gridView1.Columns(CallerVerifier.GetString2(-1144325792)).Width = 200
+            _gridView1.Columns(CallerVerifier.GetString2(-1144325805)).Width = 200
 
             ' The combo editors are attached before any rows are added.
             SetupItemComboColumns()
@@ -156,10 +156,10 @@ Partial Public NotInheritable Class SettingsForm6
 
                         ' AddNewRow focuses the new row, so FocusedRowHandle targets it.
                         ' UpdateCurrentRow then commits it before the next entry.
-                        GridView1.AddNewRow()
-                        GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144325792)), leftPart)
-                        GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144325805)), rightPart)
-                        GridView1.UpdateCurrentRow()
+                        _gridView1.AddNewRow()
+                        _gridView1.SetRowCellValue(_gridView1.FocusedRowHandle, _gridView1.Columns(CallerVerifier.GetString2(-1144325792)), leftPart)
+                        _gridView1.SetRowCellValue(_gridView1.FocusedRowHandle, _gridView1.Columns(CallerVerifier.GetString2(-1144325805)), rightPart)
+                        _gridView1.UpdateCurrentRow()
                     End If
                 End If
             Next
@@ -176,15 +176,15 @@ Partial Public NotInheritable Class SettingsForm6
     ''' </summary>
     Private Sub SetupItemComboColumns()
         Try
-            If Not gridControl1.RepositoryItems.Contains(_comboBoxItem) Then
+            If Not GetGrid1.RepositoryItems.Contains(_comboBoxItem) Then
                 Dim names As List(Of String)
                 names = AppHelper.GetPrinterNamesWithExtras(True, True)
 
                 Call GridHelper.FillRepositoryComboBoxItems(_comboBoxItem, names, True, 12)
 
-                gridControl1.RepositoryItems.Add(_comboBoxItem)
-                GridView1.Columns(CallerVerifier.GetString2(-1144325792)).ColumnEdit = _comboBoxItem
-                GridView1.Columns(CallerVerifier.GetString2(-1144325805)).ColumnEdit = _comboBoxItem
+                GetGrid1.RepositoryItems.Add(_comboBoxItem)
+                _gridView1.Columns(CallerVerifier.GetString2(-1144325792)).ColumnEdit = _comboBoxItem
+                _gridView1.Columns(CallerVerifier.GetString2(-1144325805)).ColumnEdit = _comboBoxItem
             End If
         Catch
         End Try
@@ -254,14 +254,14 @@ Partial Public NotInheritable Class SettingsForm6
     Private Sub PopulateSkinNames()
         Try
             Dim items As DevExpress.XtraEditors.Controls.ComboBoxItemCollection
-            items = comboBox2.Properties.Items
+            items = SkinComboBox.Properties.Items
             ' Batching the adds between BeginUpdate and EndUpdate lets the list refresh once
             ' instead of once per skin.
             items.BeginUpdate()
             For Each skin As DevExpress.Skins.SkinContainer In DevExpress.Skins.SkinManager.Default.Skins
                 items.Add(skin.SkinName)
             Next
-            comboBox2.Properties.Sorted = True
+            SkinComboBox.Properties.Sorted = True
             items.EndUpdate()
         Catch
         End Try

@@ -132,7 +132,7 @@ Partial Public NotInheritable Class SettingsForm8
             noteEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144117878), String.Empty))
             phoneEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118073), String.Empty))
             emailEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118030), String.Empty))
-            TimeoutEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118060), String.Empty))
+            UserEdit2.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144118060), String.Empty))
             GridHelper.SetLookUpEditValue(summaryLookup, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144114882), String.Empty)), False)
             summaryEdit.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144114928), String.Empty))
             EnableCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142089158), False))

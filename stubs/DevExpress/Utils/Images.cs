@@ -28,8 +28,10 @@ namespace DevExpress.Utils
         }
     }
 
-    public partial class ImageCollection : Component
+    public partial class ImageCollection : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public ImageCollection() { }
         public ImageCollection(IContainer container) : this() { container?.Add(this); }
         public ImageCollectionImages Images { get; } = new ImageCollectionImages();
@@ -37,10 +39,7 @@ namespace DevExpress.Utils
         public ImageCollectionStreamer ImageStream { get; set; }
         public int Count { get { return Images.Count; } }
 
-        public void AddImage(Image image) { Images.Add(image); }
-        public void AddImage(Image image, string name) { Images.Insert(Images.Count, image, name); }
         public void InsertImage(Image image, string name, Type resourceType, int index) { Images.Insert(index, image, name); }
-        public void InsertGalleryImage(string name, string resourceName, Image image, int index) { Images.Insert(index, image, name); }
 
         public static Image GetImageListImage(object images, int index)
         {

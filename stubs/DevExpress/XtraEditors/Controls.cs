@@ -15,6 +15,60 @@ namespace DevExpress.XtraEditors
     public enum SplitFixedPanel { None, Panel1, Panel2 }
     public enum FormatConditionValueType { Automatic, Number, Percent }
     public enum FormatConditionDataUpdateTrigger { None, ValueChanged, ValueIncreased, ValueDecreased }
+    public enum FormatCondition { None, Equal, NotEqual, Between, NotBetween, Less, Greater, GreaterOrEqual, LessOrEqual, Expression }
+    public enum FormatConditionComparisonType { Greater, GreaterOrEqual }
+    public enum FormatConditionTopBottomType { Top, Bottom }
+
+    // The format conditions that a grid's format rule (GridFormatRule.Rule) holds: the values the
+    // program sets, by a predefined look's name or its own appearance.
+    public abstract class FormatConditionRuleBase
+    {
+        public string PredefinedName { get; set; }
+    }
+    public class FormatConditionRuleValue : FormatConditionRuleBase
+    {
+        public FormatCondition Condition { get; set; }
+        public object Value1 { get; set; }
+        public object Value2 { get; set; }
+        public string Expression { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+    }
+    public class FormatConditionRuleExpression : FormatConditionRuleBase
+    {
+        public string Expression { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+    }
+    public class FormatConditionRuleDataBar : FormatConditionRuleBase { }
+    public class FormatConditionRule2ColorScale : FormatConditionRuleBase { }
+    public class FormatConditionRule3ColorScale : FormatConditionRuleBase { }
+    public class FormatConditionRuleTopBottom : FormatConditionRuleBase
+    {
+        public decimal Rank { get; set; }
+        public FormatConditionValueType RankType { get; set; }
+        public FormatConditionTopBottomType TopBottom { get; set; }
+    }
+    public class FormatConditionIconSetIcon
+    {
+        public Image Icon { get; set; }
+        public string PredefinedName { get; set; }
+        public decimal Value { get; set; }
+        public FormatConditionComparisonType ValueComparison { get; set; }
+    }
+    public class FormatConditionIconSet
+    {
+        public FormatConditionValueType ValueType { get; set; }
+        public List<FormatConditionIconSetIcon> Icons { get; } = new List<FormatConditionIconSetIcon>();
+    }
+    public class FormatConditionRuleIconSet : FormatConditionRuleBase
+    {
+        public FormatConditionIconSet IconSet { get; set; }
+    }
+    public class FormatConditionRuleDataUpdate : FormatConditionRuleBase
+    {
+        public int HighlightTime { get; set; }
+        public FormatConditionIconSetIcon Icon { get; } = new FormatConditionIconSetIcon();
+        public FormatConditionDataUpdateTrigger Trigger { get; set; }
+    }
 }
 
 namespace DevExpress.XtraEditors.Controls
@@ -23,11 +77,11 @@ namespace DevExpress.XtraEditors.Controls
     public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
     public enum TextEditStyles { Standard, DisableTextEditor, HideTextEditor }
     public enum PictureSizeMode { Clip, Stretch, Zoom, StretchHorizontal, StretchVertical, Squeeze }
+    public enum CheckBoxStyle { Default, Custom, SvgCheckBox1, SvgToggle1, SvgStar1, SvgFlag1, SvgHeart1, SvgLock1, SvgThumb1, SvgYesNo1 }
     public enum CheckStyles { Standard, Radio, UserDefined, Style1, Style2, Style3, Style4, Style5, Style6, Style7, Style8, Style9, Style10, Style11, Style12, Style13, Style14, Style15, Style16 }
     public enum BestFitMode { None, BestFit, BestFitResizePopup }
     public enum ExceptionMode { Default, DisplayError, ThrowException, NoAction, Ignore }
     public enum EditValueChangedFiringMode { Default, Buffered }
-    public enum PopupCloseMode { Normal, Cancel, Immediate, CloseUpKey, ButtonClick }
     public enum CameraMenuItemVisibility { Auto, Always, Never }
     public enum SearchMode { Default, AutoComplete, AutoFilter, OnlyInPopup, AutoSearch }
 
@@ -41,7 +95,6 @@ namespace DevExpress.XtraEditors.Controls
         public string Caption { get; set; } = "";
         public bool Visible { get; set; } = true;
         public bool Enabled { get; set; } = true;
-        public bool IsLeft { get; set; }
         public int Width { get; set; } = -1;
         public object Tag { get; set; }
         public string ToolTip { get; set; }
@@ -62,13 +115,6 @@ namespace DevExpress.XtraEditors.Controls
         public void Changed() { for (int i = 0; i < Count; i++) this[i].Index = i; CollectionChanged?.Invoke(this, EventArgs.Empty); }
     }
 
-    public class ButtonPressedEventArgs : EventArgs
-    {
-        public ButtonPressedEventArgs(EditorButton button) { Button = button; }
-        public EditorButton Button { get; }
-    }
-    public delegate void ButtonPressedEventHandler(object sender, ButtonPressedEventArgs e);
-
     public class ChangingEventArgs : CancelEventArgs
     {
         public ChangingEventArgs(object oldValue, object newValue) { OldValue = oldValue; NewValue = newValue; }
@@ -79,20 +125,11 @@ namespace DevExpress.XtraEditors.Controls
 
     public class CloseUpEventArgs : EventArgs
     {
-        public CloseUpEventArgs(object value, bool acceptValue, PopupCloseMode closeMode) { Value = value; AcceptValue = acceptValue; CloseMode = closeMode; }
-        public CloseUpEventArgs(object value) : this(value, true, PopupCloseMode.Normal) { }
+        public CloseUpEventArgs(object value, bool acceptValue) { Value = value; AcceptValue = acceptValue; }
         public object Value { get; set; }
         public bool AcceptValue { get; set; }
-        public PopupCloseMode CloseMode { get; }
     }
     public delegate void CloseUpEventHandler(object sender, CloseUpEventArgs e);
-
-    public class ClosedEventArgs : EventArgs
-    {
-        public ClosedEventArgs(PopupCloseMode closeMode) { CloseMode = closeMode; }
-        public PopupCloseMode CloseMode { get; }
-    }
-    public delegate void ClosedEventHandler(object sender, ClosedEventArgs e);
 
     // Raised by a grid when an editor's value is validated; handlers set Valid and ErrorText.
     public class BaseContainerValidateEditorEventArgs : EventArgs
@@ -111,7 +148,6 @@ namespace DevExpress.XtraEditors.Controls
         public Exception Exception { get; }
         public ExceptionMode ExceptionMode { get; set; }
         public string WindowCaption { get; set; }
-        public string WindowText { get; set; }
     }
 
     public class InvalidValueExceptionEventArgs : ExceptionEventArgs
@@ -119,7 +155,6 @@ namespace DevExpress.XtraEditors.Controls
         public InvalidValueExceptionEventArgs(string errorText, Exception exception, object value) : base(errorText, exception) { Value = value; }
         public object Value { get; }
     }
-    public delegate void InvalidValueExceptionEventHandler(object sender, InvalidValueExceptionEventArgs e);
 
     // Items of combo boxes, radio groups and checked lists.
     public class ComboBoxItemCollection : List<object>
@@ -215,39 +250,11 @@ namespace DevExpress.XtraEditors.Controls
         public new IEnumerator<CheckedListBoxItem> GetEnumerator() { foreach (CheckedListBoxItem i in Store) yield return i; }
     }
 
-    public class ImageComboBoxItem
-    {
-        public ImageComboBoxItem() { }
-        public ImageComboBoxItem(object value) { Value = value; Description = Convert.ToString(value); }
-        public ImageComboBoxItem(string description, object value) { Description = description; Value = value; }
-        public ImageComboBoxItem(string description, object value, int imageIndex) : this(description, value) { ImageIndex = imageIndex; }
-        public ImageComboBoxItem(string description, int imageIndex) : this(description, (object)description, imageIndex) { }
-        public object Value { get; set; }
-        public string Description { get; set; }
-        public int ImageIndex { get; set; } = -1;
-        public override string ToString() { return Description; }
-    }
-
-    public class ImageComboBoxItemCollection : List<ImageComboBoxItem>
-    {
-        public event EventHandler CollectionChanged;
-        public new void Add(ImageComboBoxItem item) { base.Add(item); CollectionChanged?.Invoke(this, EventArgs.Empty); }
-        public void AddRange(ImageComboBoxItem[] items) { base.AddRange(items); CollectionChanged?.Invoke(this, EventArgs.Empty); }
-        public new void Clear() { base.Clear(); CollectionChanged?.Invoke(this, EventArgs.Empty); }
-        public ImageComboBoxItem GetItem(object value) { return Find(i => Equals(i.Value, value)); }
-    }
-
     // A column of a lookup's popup.
     public class LookUpColumnInfo
     {
-        public LookUpColumnInfo() { }
         public LookUpColumnInfo(string fieldName) { FieldName = fieldName; Caption = fieldName; }
-        public LookUpColumnInfo(string fieldName, string caption) : this(fieldName) { Caption = caption; }
-        public LookUpColumnInfo(string fieldName, string caption, int width) : this(fieldName, caption) { Width = width; }
         public LookUpColumnInfo(string fieldName, int width) : this(fieldName) { Width = width; }
-        public LookUpColumnInfo(string fieldName, int width, string caption) : this(fieldName, caption, width) { }
-        public LookUpColumnInfo(string fieldName, string caption, int width, FormatType formatType, string formatString, bool visible, HorzAlignment alignment)
-            : this(fieldName, caption, width) { FormatType = formatType; FormatString = formatString; Visible = visible; Alignment = alignment; }
         public string FieldName { get; set; }
         public string Caption { get; set; }
         public int Width { get; set; } = 20;
@@ -263,12 +270,4 @@ namespace DevExpress.XtraEditors.Controls
         public LookUpColumnInfo this[string fieldName] { get { return Find(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)); } }
         public int VisibleCount { get { return FindAll(c => c.Visible).Count; } }
     }
-
-    public class ProcessNewValueEventArgs : EventArgs
-    {
-        public ProcessNewValueEventArgs(object displayValue) { DisplayValue = displayValue; }
-        public object DisplayValue { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void ProcessNewValueEventHandler(object sender, ProcessNewValueEventArgs e);
 }

@@ -24,35 +24,16 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemRichTextEdit : RepositoryItemMemoEdit
     {
+        public override string EditorTypeName { get { return "MemoEdit"; } }
         public object DocumentFormat { get; set; }
         public Encoding Encoding { get; set; }
     }
 
-    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { }
+    public class RepositoryItemPageNumberEdit : RepositoryItemSpinEdit { public override string EditorTypeName { get { return "SpinEdit"; } } }
 }
 
 namespace DevExpress.XtraEditors
 {
-    public class FontEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemFontEdit(); }
-    }
-
-    public class PopupGalleryEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPopupGalleryEdit(); }
-    }
-
-    public class RichTextEdit : MemoEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemRichTextEdit(); }
-    }
-
-    public class PageNumberEdit : SpinEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPageNumberEdit(); }
-    }
-
     // Draws the code of Text (or BinaryData) in the symbology set, centred in the control.
     public class BarCodeControl : BaseControl
     {

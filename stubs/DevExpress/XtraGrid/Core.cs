@@ -20,7 +20,8 @@ using DevExpress.XtraGrid.Views.Grid;
 
 namespace DevExpress.XtraGrid
 {
-    public partial class GridControl : UserControl, ISupportInitialize
+    // An editor container (a UserControl that holds the repository items of its cells), as the callers cast it.
+    public partial class GridControl : DevExpress.XtraEditors.Container.EditorContainer, ISupportInitialize
     {
         public const int InvalidRowHandle = int.MinValue;
         public const int NewItemRowHandle = int.MinValue + 1;
@@ -134,6 +135,9 @@ namespace DevExpress.XtraGrid
         public void HideCustomization() { var v = MainView as GridView; if (v != null) v.HideCustomization(); }
         public DevExpress.XtraGrid.Views.Grid.Customization.CustomizationForm CustomizationForm { get { var v = MainView as GridView; return v == null ? null : v.CustomizationForm; } }
 
+        // The rows' right-click menu is the grid's.
+        protected override void OnContextMenuStripChanged(EventArgs e) { base.OnContextMenuStripChanged(e); Table.ContextMenuStrip = ContextMenuStrip; }
+
         protected override void Dispose(bool disposing)
         {
             if (disposing) Table.Dispose();
@@ -222,8 +226,10 @@ namespace DevExpress.XtraGrid
 
 namespace DevExpress.XtraGrid.Views.Base
 {
-    public partial class BaseView : Component
+    public partial class BaseView : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         GridControl grid;
         internal int UpdateDepth;
 

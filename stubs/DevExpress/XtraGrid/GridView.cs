@@ -84,7 +84,9 @@ namespace DevExpress.XtraGrid.Views.Grid
                 : focusCellOnly ? DataGridViewSelectionMode.CellSelect : DataGridViewSelectionMode.FullRowSelect;
             t.ScrollBars = horzScroll == ScrollVisibility.Never ? ScrollBars.Vertical : ScrollBars.Both;
             foreach (var c in Columns) c.Apply();
+            ApplyViewAppearance(t);
         }
+        partial void ApplyViewAppearance(DataGridView table);
         bool focusCellOnly { get { return behavior.Editable && !behavior.ReadOnly && !selection.MultiSelect; } }
 
         bool AllowNewItemRow { get { return view.NewItemRowPosition != NewItemRowPosition.None && behavior.AllowAddRows && behavior.Editable && !behavior.ReadOnly; } }
@@ -130,6 +132,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         public void CollapseAllGroups() { }
         public int GetChildRowCount(int rowHandle) { return 0; }
         public int GetChildRowHandle(int rowHandle, int childIndex) { return GridControl.InvalidRowHandle; }
+        // Rows are not grouped here, so no group row leads to a data row.
+        public int GetDataRowHandleByGroupRowHandle(int groupRowHandle) { return GridControl.InvalidRowHandle; }
         public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
         public bool GetMasterRowExpanded(int rowHandle) { return false; }
 
@@ -227,6 +231,8 @@ namespace DevExpress.XtraGrid
         public string Name { get; set; }
         public GridColumn Column { get; set; }
         public GridColumn ColumnApplyTo { get; set; }
+        // The editors' format condition (value, expression, data bar...) that decides the cells' look.
+        public object Rule { get; set; }
         public bool ApplyToRow { get; set; }
         public bool Enabled { get; set; } = true;
     }
