@@ -2,18 +2,18 @@ Partial Public NotInheritable Class AppHost
 
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents StaticItem012 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button297 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SubItem90 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents SubItem91 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents GetBarStatic13 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ScheduleStatusItem As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents StaticItem022 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents bbtnLock As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetMenuButton14 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetBarStatic11 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents GetBarStatic12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button298 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button299 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button300 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BeFormButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button3022 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button3032 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button304 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SubItem92 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents GetBarStatic10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Button305 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button306 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button307 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button308 As DevExpress.XtraBars.BarButtonItem

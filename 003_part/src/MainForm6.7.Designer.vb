@@ -14,19 +14,19 @@ Partial Public NotInheritable Class AppHost
     Friend WithEvents Button170 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button171 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SubItem55 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ToolbarItem30 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarItem09 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button173 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarSubItem062 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents Button174 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents HyperLinkEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemHyperLinkEdit
     Friend WithEvents Button175 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarItem31 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarItem13 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ToolbarSubItem07 As DevExpress.XtraBars.BarSubItem
-    Friend WithEvents ToolbarItem34 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarItem14 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SubItem58 As DevExpress.XtraBars.BarSubItem
     Friend WithEvents Button178 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button179 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ToolbarItem28 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolbarItem17 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button181 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button1822 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents Button1832 As DevExpress.XtraBars.BarButtonItem

@@ -3,11 +3,11 @@ Imports DevExpress.XtraBars
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents ToolbarItem29 As BarButtonItem
+    Friend WithEvents ToolbarButton1 As BarButtonItem
 
-    Friend WithEvents ToolbarItem32 As BarButtonItem
+    Friend WithEvents ToolbarButton2 As BarButtonItem
 
-    Friend WithEvents ToolbarItem33 As BarButtonItem
+    Friend WithEvents ToolbarButton3 As BarButtonItem
 
     Friend WithEvents ToolbarMenu1 As BarSubItem
 
@@ -15,7 +15,7 @@ Partial Public NotInheritable Class AppHost
 
     Friend WithEvents Button2322 As BarButtonItem
 
-    Friend WithEvents ToolbarItem02 As BarButtonItem
+    Friend WithEvents ToolbarButton5 As BarButtonItem
 
     Friend WithEvents Button234 As BarButtonItem
 
