@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class AccountForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents LogGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridFourth As DevExpress.XtraGrid.GridControl
 
     ''' <summary>
     ''' Errors are swallowed so that saving bounds or the name can never block the form from
@@ -163,6 +163,14 @@ Partial Public NotInheritable Class AccountForm
             _pollTimer.Enabled = True
             UpdateStatusItem()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The poll timer's unattended run: the record transfer OnExecuteClicked starts, without asking
+    ''' and without messages.
+    ''' </summary>
+    Private Sub RunSilentTransfer()
+        DataImportHelper.TransferRecords(_filePath2, _accessCode, _period, ShowHiddenCheck.Checked, Integer.Parse(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144149713)))), SummaryGridView, SaveProgress, False, False)
     End Sub
 
     ''' <summary>

@@ -81,7 +81,7 @@ Partial Public NotInheritable Class AccountForm
                     ' Exceptions from the import are swallowed by the empty Catch, so they reach
                     ' neither the outer handler nor the user. The Finally hides WaitPanel on every
                     ' path.
-                    If DataImportHelper.ImportDataFiles(_filePath2, _accessCode, _period, DetailGridView, FooterProgress, True, True, NoteLabel, MainGroupLabel, password) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
+                    If DataImportHelper.ImportDataFiles(_filePath2, _accessCode, _period, DetailGridView, FooterProgress, True, True, NoteLabel, AmountLabel, password) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
                 Catch
                 Finally
                     WaitPanel.Visible = False
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class AccountForm
     End Sub
 
     Private Sub OnShowLogClick(sender As Object, e As EventArgs)
-        GridHelper.BindNoteColumn(LogGrid, ResultGridView, False)
+        GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
     End Sub
 
     Private Sub OnShowHistoryClick(sender As Object, e As EventArgs)
@@ -277,7 +277,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            ExportButton.Enabled = False
+            FilterButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142852603)) & CallerVerifier.GetString2(-1144108132)
@@ -295,14 +295,14 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142850337) & ex.Message.ToString(), 10000)
         Finally
-            ExportButton.Enabled = True
+            FilterButton.Enabled = True
         End Try
     End Sub
 
     Private Function TryConnect(filePath As String, accessCode As String, period As Integer, showError As Boolean) As Boolean
         Dim affected As Integer
         Try
-            GridHelper.BindNoteColumn(LogGrid, ResultGridView, False)
+            GridHelper.BindNoteColumn(ResultGrid, ResultGridView, False)
             ' The period is appended as text, so period 7 gives the base statement followed by
             ' "7". affected is filled by the call and only chooses which log line is written.
             DataAccess.ExecuteNonQueryTransactionAt(CallerVerifier.GetString2(-1142850348) & CStr(period), accessCode, affected, 30)
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            ApplyButton.Enabled = False
+            SyncFilesButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142850215)) & CallerVerifier.GetString2(-1144108132)
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142849856) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            ApplyButton.Enabled = True
+            SyncFilesButton.Enabled = True
         End Try
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            ResetButton.Enabled = False
+            SyncWithOptionsButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142849827)) & CallerVerifier.GetString2(-1144108132)
@@ -384,14 +384,14 @@ Partial Public NotInheritable Class AccountForm
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144252330), False) = 0 Then firstOption = True Else firstOption = False
                     Dim secondOption As Boolean
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142053676), False) = 0 Then secondOption = True Else secondOption = False
-                    If DataImportHelper.SyncDatabaseWithOptions(_filePath2, _accessCode, _period, DataGridView, DetailProgress, True, False, firstOption, secondOption) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
+                    If DataImportHelper.SyncDatabase(_filePath2, _accessCode, _period, DataGridView, DetailProgress, True, False, firstOption, secondOption) Then GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142502367)), 5000) Else GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142501906)), 10000)
                 Catch
                 End Try
             End If
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142850022) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            ResetButton.Enabled = True
+            SyncWithOptionsButton.Enabled = True
         End Try
     End Sub
 
@@ -411,7 +411,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            CancelButton.Enabled = False
+            ShowLocalFilesButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142850025)) & CallerVerifier.GetString2(-1144108132)
@@ -426,7 +426,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142849648) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            CancelButton.Enabled = True
+            ShowLocalFilesButton.Enabled = True
         End Try
     End Sub
 
@@ -441,7 +441,7 @@ Partial Public NotInheritable Class AccountForm
                 Return
             End If
 
-            RefreshButton.Enabled = False
+            DownloadButton.Enabled = False
 
             Dim message As String = TranslationModule.Translate(CallerVerifier.GetString2(-1144389053)) & CallerVerifier.GetString2(-1144108132)
             message = message & TranslationModule.Translate(CallerVerifier.GetString2(-1142849683)) & CallerVerifier.GetString2(-1144108132)
@@ -456,7 +456,7 @@ Partial Public NotInheritable Class AccountForm
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142865686) & ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
-            RefreshButton.Enabled = True
+            DownloadButton.Enabled = True
         End Try
     End Sub
 

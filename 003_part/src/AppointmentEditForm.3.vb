@@ -158,7 +158,7 @@ Partial Public NotInheritable Class AppointmentEditForm
             Try
                 Me.EndDateEdit.DateTime = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.Start
                 Me.EndTimeEdit.Time = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.Start
-                Me.ToDateEdit.DateTime = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.End
+                Me.StartDateEdit.DateTime = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.End
                 Me.StartTimeEdit.Time = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.End
                 Me.TypeLookup.EditValue = ServiceRegistry.GetSlot76.Scheduler.SelectedResource.Id
             Catch
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         Finally
             ' Runs on every path, including a failed load, so the menu links are always cleared
             ' and the form always translated.
-            Me.ViewSubItem.ClearLinks()
+            Me.ActionsMenu.ClearLinks()
             TranslationModule.TranslateForm(Me, Me.ToolbarManager, Nothing)
         End Try
     End Sub
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class AppointmentEditForm
             ' Editors are attached after the data source and layout are in place, because
             ' ConfigureLookUps finds columns by field name.
             ConfigureLookUps()
-            ConfigureMainGrid(MainGridView)
+            ConfigureGridColumns(MainGridView)
             ' Forces the grid to build its views and columns now rather than when it is first
             ' shown.
             MainGrid.ForceInitialize()

@@ -105,7 +105,7 @@ Partial Class BarGridForm
         Me.ŞablonAlertsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DeliverxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem_paylas_show_delivery_cards = New System.Windows.Forms.ToolStripMenuItem()
-        Me.gridV = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridView_notepad_events = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.BarSubItem1 = New DevExpress.XtraBars.BarButtonItem()
         Me.GridSplitContainer = New DevExpress.XtraGrid.GridSplitContainer()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -113,7 +113,7 @@ Partial Class BarGridForm
         CType(Me.TextEditor, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.grid_control_notepad_events, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
-        CType(Me.gridV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView_notepad_events, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridSplitContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridSplitContainer.SuspendLayout()
         Me.SuspendLayout()
@@ -421,12 +421,12 @@ Partial Class BarGridForm
         Me.grid_control_notepad_events.EmbeddedNavigator.Buttons.EndEdit.Visible = False
         Me.grid_control_notepad_events.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.grid_control_notepad_events.Location = New System.Drawing.Point(0, 0)
-        Me.grid_control_notepad_events.MainView = Me.gridV
+        Me.grid_control_notepad_events.MainView = Me.GridView_notepad_events
         Me.grid_control_notepad_events.Name = "grid_control_notepad_events"
         Me.grid_control_notepad_events.Size = New System.Drawing.Size(1007, 530)
         Me.grid_control_notepad_events.TabIndex = 4
         Me.grid_control_notepad_events.UseEmbeddedNavigator = True
-        Me.grid_control_notepad_events.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gridV})
+        Me.grid_control_notepad_events.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView_notepad_events})
         '
         'ContextMenuStrip1
         '
@@ -827,30 +827,30 @@ Partial Class BarGridForm
         '
         'GridView_notepad_events
         '
-        Me.gridV.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.gridV.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.gridV.ColumnPanelRowHeight = 50
-        Me.gridV.GridControl = Me.grid_control_notepad_events
-        Me.gridV.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
-        Me.gridV.IndicatorWidth = 45
-        Me.gridV.Name = "GridView_notepad_events"
-        Me.gridV.OptionsBehavior.AllowIncrementalSearch = True
-        Me.gridV.OptionsBehavior.Editable = False
-        Me.gridV.OptionsBehavior.ReadOnly = True
-        Me.gridV.OptionsCustomization.AllowRowSizing = True
-        Me.gridV.OptionsFind.AlwaysVisible = True
-        Me.gridV.OptionsFind.FindMode = DevExpress.XtraEditors.FindMode.Always
-        Me.gridV.OptionsMenu.EnableGroupRowMenu = True
-        Me.gridV.OptionsMenu.ShowConditionalFormattingItem = True
-        Me.gridV.OptionsMenu.ShowFooterItem = True
-        Me.gridV.OptionsMenu.ShowGroupSummaryEditorItem = True
-        Me.gridV.OptionsSelection.EnableAppearanceFocusedCell = False
-        Me.gridV.OptionsSelection.MultiSelect = True
-        Me.gridV.OptionsView.ColumnAutoWidth = False
-        Me.gridV.OptionsView.EnableAppearanceEvenRow = True
-        Me.gridV.OptionsView.EnableAppearanceOddRow = True
-        Me.gridV.OptionsView.RowAutoHeight = True
-        Me.gridV.OptionsView.ShowAutoFilterRow = True
+        Me.GridView_notepad_events.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView_notepad_events.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridView_notepad_events.ColumnPanelRowHeight = 50
+        Me.GridView_notepad_events.GridControl = Me.grid_control_notepad_events
+        Me.GridView_notepad_events.HorzScrollVisibility = DevExpress.XtraGrid.Views.Base.ScrollVisibility.Always
+        Me.GridView_notepad_events.IndicatorWidth = 45
+        Me.GridView_notepad_events.Name = "GridView_notepad_events"
+        Me.GridView_notepad_events.OptionsBehavior.AllowIncrementalSearch = True
+        Me.GridView_notepad_events.OptionsBehavior.Editable = False
+        Me.GridView_notepad_events.OptionsBehavior.ReadOnly = True
+        Me.GridView_notepad_events.OptionsCustomization.AllowRowSizing = True
+        Me.GridView_notepad_events.OptionsFind.AlwaysVisible = True
+        Me.GridView_notepad_events.OptionsFind.FindMode = DevExpress.XtraEditors.FindMode.Always
+        Me.GridView_notepad_events.OptionsMenu.EnableGroupRowMenu = True
+        Me.GridView_notepad_events.OptionsMenu.ShowConditionalFormattingItem = True
+        Me.GridView_notepad_events.OptionsMenu.ShowFooterItem = True
+        Me.GridView_notepad_events.OptionsMenu.ShowGroupSummaryEditorItem = True
+        Me.GridView_notepad_events.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.GridView_notepad_events.OptionsSelection.MultiSelect = True
+        Me.GridView_notepad_events.OptionsView.ColumnAutoWidth = False
+        Me.GridView_notepad_events.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView_notepad_events.OptionsView.EnableAppearanceOddRow = True
+        Me.GridView_notepad_events.OptionsView.RowAutoHeight = True
+        Me.GridView_notepad_events.OptionsView.ShowAutoFilterRow = True
         '
         'BarSubItem1
         '
@@ -890,12 +890,39 @@ Partial Class BarGridForm
         CType(Me.TextEditor, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.grid_control_notepad_events, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
-        CType(Me.gridV, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView_notepad_events, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridSplitContainer, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridSplitContainer.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+        ' Bar items that the code of the other pieces uses and no designer piece creates, on the main
+        ' menu bar, each check item starting the handler that reads it.
+        Me.ctvMultiSelect = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3FindControl = New DevExpress.XtraBars.BarCheckItem()
+        Me.barViewGroupbyBox = New DevExpress.XtraBars.BarCheckItem()
+        Me.barViewFilterBar = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3MultiSelect = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3AutoWidth = New DevExpress.XtraBars.BarCheckItem()
+        Me.barPage3ShowFooter = New DevExpress.XtraBars.BarCheckItem()
+        Me.viewOptionItem1 = New DevExpress.XtraBars.BarCheckItem()
+        Me.viewOptionItem2 = New DevExpress.XtraBars.BarCheckItem()
+        Me.BarItem17 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem19 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem20 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem21 = New DevExpress.XtraBars.BarButtonItem()
+        Me.comboBarEditItem = New DevExpress.XtraBars.BarEditItem()
+        Me.comboBarEditItem.Edit = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        AddHandler Me.barPage3FindControl.CheckedChanged, AddressOf ToggleFindPanel
+        AddHandler Me.barViewGroupbyBox.CheckedChanged, AddressOf ToggleGroupPanel
+        AddHandler Me.barViewFilterBar.CheckedChanged, AddressOf ToggleAutoFilterRow
+        AddHandler Me.ctvMultiSelect.CheckedChanged, AddressOf ToggleMultiSelectMode
+        AddHandler Me.barPage3MultiSelect.CheckedChanged, AddressOf ToggleMultiSelect
+        AddHandler Me.barPage3AutoWidth.CheckedChanged, AddressOf ToggleColumnAutoWidth
+        AddHandler Me.barPage3ShowFooter.CheckedChanged, AddressOf ToggleFooter
+        Me.MainMenuBar.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.ctvMultiSelect, Me.barPage3FindControl, Me.barViewGroupbyBox, Me.barViewFilterBar,
+            Me.barPage3MultiSelect, Me.barPage3AutoWidth, Me.barPage3ShowFooter, Me.viewOptionItem1, Me.viewOptionItem2, Me.BarItem17, Me.BarItem19, Me.BarItem20,
+            Me.BarItem21, Me.comboBarEditItem})
     End Sub
 
 End Class

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class BarGridForm
     Friend WithEvents MainMenuBar As DevExpress.XtraBars.Bar
     Friend WithEvents bbi_btn_refresh_info As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents grid_control_notepad_events As DevExpress.XtraGrid.GridControl
-    Friend WithEvents gridV As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView_notepad_events As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents bbi_check_edit_info_donen_fatura As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents bbi_check_edit_show_all_pttavm As DevExpress.XtraBars.BarCheckItem
     Friend WithEvents bbi_add_flan As DevExpress.XtraBars.BarButtonItem
@@ -164,24 +164,24 @@ Partial Public NotInheritable Class BarGridForm
         ' The showItem flags map to toolbar items by parameter order, not by item number:
         ' showItem2 drives buttonItem2, but showItem6 drives buttonItem4 and showItem7 drives
         ' buttonItem1. Keep this mapping in step with the constructor signature.
-        bbi_btn_refresh_info.Visibility = GridHelper.BoolToIndex(showItem1)
+        BarItem17.Visibility = GridHelper.BoolToIndex(showItem1)
         bbi_add_kunye_alert_recovery_after_30_gun_done.Visibility = GridHelper.BoolToIndex(showItem2)
-        bbi_add_flan.Visibility = GridHelper.BoolToIndex(showItem3)
-        bbi_btn_open_event_notepad.Visibility = GridHelper.BoolToIndex(showItem4)
-        bbi_btn_recovery_kab_checks.Visibility = GridHelper.BoolToIndex(showItem5)
+        BarItem19.Visibility = GridHelper.BoolToIndex(showItem3)
+        BarItem20.Visibility = GridHelper.BoolToIndex(showItem4)
+        BarItem21.Visibility = GridHelper.BoolToIndex(showItem5)
         bbi_check_edit_info_donen_fatura.Visibility = GridHelper.BoolToIndex(showItem6)
         bbi_alert_recovery_after_20_gun_done.Visibility = GridHelper.BoolToIndex(showItem7)
 
         ' MultiSelectMode below only changes behaviour when MultiSelect is True. With multiSelect
         ' False, a single row or cell is selected whichever mode is set.
-        gridV.OptionsSelection.MultiSelect = multiSelect
+        GridView_notepad_events.OptionsSelection.MultiSelect = multiSelect
 
         ' RowSelect selects whole rows. CellSelect lets the user select blocks of individual cells
         ' across rows and columns.
         If rowSelect Then
-            gridV.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
+            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
-            gridV.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+            GridView_notepad_events.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
 
         ' This runs last, after InitializeComponent, so the designer's size and location cannot
@@ -202,4 +202,18 @@ Partial Public NotInheritable Class BarGridForm
         MyBase.Dispose(disposing)
     End Sub
 
+    Friend WithEvents ctvMultiSelect As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3FindControl As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barViewGroupbyBox As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barViewFilterBar As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3MultiSelect As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3AutoWidth As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barPage3ShowFooter As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents viewOptionItem1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents viewOptionItem2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarItem19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarItem20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarItem21 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents comboBarEditItem As DevExpress.XtraBars.BarEditItem
 End Class

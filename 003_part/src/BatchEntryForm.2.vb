@@ -16,7 +16,7 @@ Partial Public NotInheritable Class BatchEntryForm
     Friend WithEvents LabelControl36 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GridWersjeOpodatkowania As DevExpress.XtraGrid.GridControl
-    Friend WithEvents grdSPrice As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridWersjeOpodatkowaniaView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DataRaport As DevExpress.XtraEditors.TextEdit
@@ -75,4 +75,58 @@ Partial Public NotInheritable Class BatchEntryForm
         FormLauncher.SaveFormBounds(Me)
     End Sub
 
+    Friend WithEvents grdSPrice As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LinesGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents H_Ditta_codice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fhes As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SecondAccountEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents H_Ditta As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SourceTagLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grvData As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DepartmentId As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents gridSPrice As DevExpress.XtraGrid.GridControl
+    Friend WithEvents H_Data_Fine_Validita_Listini As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents H_Data_Inizio_Validita_Listini As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents H_Cliente_codice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents H_Destinazione_codice As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents Totale_Rigat As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents hescari As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lenk As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RateEditItem As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EmployeeId As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents H_Destinazione As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NumericUpDown1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Riga_SconT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotaleIva4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Riga_TrasportoT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Riga_ImponibileT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Riga_SubttotaleT1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ob_Cust As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ob_Disc As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Riga_TrasportoT2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotaleRiga As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Riga_ScontoT2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Riga_SubttotaleT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotaleRiga1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Riga_TasRicT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Totale_DocumentoT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents fhen As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents fhem As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents hesbor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents hesalc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GrandTotalEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AmountEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PrintButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PreviewButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents UserMaNv As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents UserThucHien As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents DateBegin As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents DateEnd As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents VatId As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ob_ContP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ob_SPPrice As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cboCom As DevExpress.XtraEditors.TextEdit
 End Class

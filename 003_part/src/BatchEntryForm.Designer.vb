@@ -62,7 +62,7 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.GridWersjeOpodatkowania = New DevExpress.XtraGrid.GridControl()
         Me.GridWersjeOpodatkowaniaContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.UsunWieleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.grdSPrice = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridWersjeOpodatkowaniaView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButton5 = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GroupFirma, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.Ustawienia.SuspendLayout()
         CType(Me.GridWersjeOpodatkowania, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridWersjeOpodatkowaniaContextMenuStrip.SuspendLayout()
-        CType(Me.grdSPrice, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridWersjeOpodatkowaniaView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupFirma
@@ -720,12 +720,12 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.GridWersjeOpodatkowania.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridWersjeOpodatkowania.EmbeddedNavigator.Buttons.Remove.Visible = False
         Me.GridWersjeOpodatkowania.Location = New System.Drawing.Point(2, 23)
-        Me.GridWersjeOpodatkowania.MainView = Me.grdSPrice
+        Me.GridWersjeOpodatkowania.MainView = Me.GridWersjeOpodatkowaniaView
         Me.GridWersjeOpodatkowania.Name = "GridWersjeOpodatkowania"
         Me.GridWersjeOpodatkowania.Size = New System.Drawing.Size(976, 309)
         Me.GridWersjeOpodatkowania.TabIndex = 14
         Me.GridWersjeOpodatkowania.UseEmbeddedNavigator = True
-        Me.GridWersjeOpodatkowania.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grdSPrice})
+        Me.GridWersjeOpodatkowania.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridWersjeOpodatkowaniaView})
         '
         'GridWersjeOpodatkowaniaContextMenuStrip
         '
@@ -742,27 +742,27 @@ Partial Public NotInheritable Class BatchEntryForm
         '
         'GridWersjeOpodatkowaniaView
         '
-        Me.grdSPrice.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.grdSPrice.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.grdSPrice.Appearance.GroupRow.Options.UseFont = True
-        Me.grdSPrice.Appearance.GroupRow.Options.UseForeColor = True
-        Me.grdSPrice.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.grdSPrice.Appearance.HeaderPanel.Options.UseFont = True
-        Me.grdSPrice.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.grdSPrice.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.grdSPrice.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.grdSPrice.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.grdSPrice.Appearance.Row.Options.UseFont = True
-        Me.grdSPrice.ColumnPanelRowHeight = 50
-        Me.grdSPrice.GridControl = Me.GridWersjeOpodatkowania
-        Me.grdSPrice.Name = "GridWersjeOpodatkowaniaView"
-        Me.grdSPrice.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.grdSPrice.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.grdSPrice.OptionsBehavior.Editable = False
-        Me.grdSPrice.OptionsNavigation.EnterMoveNextColumn = True
-        Me.grdSPrice.OptionsSelection.MultiSelect = True
-        Me.grdSPrice.OptionsView.RowAutoHeight = True
-        Me.grdSPrice.OptionsView.ShowGroupPanel = False
+        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.Options.UseFont = True
+        Me.GridWersjeOpodatkowaniaView.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridWersjeOpodatkowaniaView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridWersjeOpodatkowaniaView.Appearance.Row.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.GridWersjeOpodatkowaniaView.Appearance.Row.Options.UseFont = True
+        Me.GridWersjeOpodatkowaniaView.ColumnPanelRowHeight = 50
+        Me.GridWersjeOpodatkowaniaView.GridControl = Me.GridWersjeOpodatkowania
+        Me.GridWersjeOpodatkowaniaView.Name = "GridWersjeOpodatkowaniaView"
+        Me.GridWersjeOpodatkowaniaView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridWersjeOpodatkowaniaView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.GridWersjeOpodatkowaniaView.OptionsBehavior.Editable = False
+        Me.GridWersjeOpodatkowaniaView.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GridWersjeOpodatkowaniaView.OptionsSelection.MultiSelect = True
+        Me.GridWersjeOpodatkowaniaView.OptionsView.RowAutoHeight = True
+        Me.GridWersjeOpodatkowaniaView.OptionsView.ShowGroupPanel = False
         '
         'SimpleButton4
         '
@@ -836,9 +836,75 @@ Partial Public NotInheritable Class BatchEntryForm
         Me.Ustawienia.ResumeLayout(False)
         CType(Me.GridWersjeOpodatkowania, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridWersjeOpodatkowaniaContextMenuStrip.ResumeLayout(False)
-        CType(Me.grdSPrice, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridWersjeOpodatkowaniaView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
+        ' Controls that the code of the other pieces uses and no designer piece creates, and a button
+        ' for each job that nothing else starts, in one panel along the bottom (ControlLayout).
+        Me.grdSPrice = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LinesGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.H_Ditta_codice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.fhes = New DevExpress.XtraEditors.TextEdit()
+        Me.SecondAccountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.H_Ditta = New DevExpress.XtraEditors.TextEdit()
+        Me.SourceTagLabel = New DevExpress.XtraEditors.LabelControl()
+        Me.grvData = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.DepartmentId = New DevExpress.XtraEditors.TextEdit()
+        Me.gridSPrice = New DevExpress.XtraGrid.GridControl()
+        Me.H_Data_Fine_Validita_Listini = New DevExpress.XtraEditors.LookUpEdit()
+        Me.H_Data_Inizio_Validita_Listini = New DevExpress.XtraEditors.LookUpEdit()
+        Me.H_Cliente_codice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.H_Destinazione_codice = New DevExpress.XtraEditors.LookUpEdit()
+        Me.GridControl2 = New DevExpress.XtraGrid.GridControl()
+        Me.Totale_Rigat = New DevExpress.XtraEditors.TextEdit()
+        Me.hescari = New DevExpress.XtraEditors.TextEdit()
+        Me.lenk = New DevExpress.XtraEditors.TextEdit()
+        Me.RateEditItem = New DevExpress.XtraEditors.TextEdit()
+        Me.EmployeeId = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.H_Destinazione = New DevExpress.XtraEditors.TextEdit()
+        Me.NumericUpDown1 = New DevExpress.XtraEditors.SpinEdit()
+        Me.Riga_SconT = New DevExpress.XtraEditors.TextEdit()
+        Me.TotaleIva4 = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_TrasportoT = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_ImponibileT = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_SubttotaleT1 = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_Cust = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_Disc = New DevExpress.XtraEditors.LookUpEdit()
+        Me.Riga_TrasportoT2 = New DevExpress.XtraEditors.TextEdit()
+        Me.TotaleRiga = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_ScontoT2 = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_SubttotaleT = New DevExpress.XtraEditors.TextEdit()
+        Me.TotaleRiga1 = New DevExpress.XtraEditors.TextEdit()
+        Me.Riga_TasRicT = New DevExpress.XtraEditors.TextEdit()
+        Me.Totale_DocumentoT = New DevExpress.XtraEditors.TextEdit()
+        Me.fhen = New DevExpress.XtraEditors.TextEdit()
+        Me.fhem = New DevExpress.XtraEditors.TextEdit()
+        Me.hesbor = New DevExpress.XtraEditors.TextEdit()
+        Me.hesalc = New DevExpress.XtraEditors.TextEdit()
+        Me.TotalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.GrandTotalEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.AmountEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PrintButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.PreviewButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.UserMaNv = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.UserThucHien = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.DateBegin = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.DateEnd = New DevExpress.XtraEditors.SearchLookUpEdit()
+        Me.VatId = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_ContP = New DevExpress.XtraEditors.TextEdit()
+        Me.ob_SPPrice = New DevExpress.XtraEditors.TextEdit()
+        Me.cboCom = New DevExpress.XtraEditors.TextEdit()
+        Me.gridSPrice.MainView = Me.grdSPrice
+        Me.GridControl2.MainView = Me.GridView2
+        Me.Controls.Add(DockedPanel(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.LinesGridView}, New DevExpress.XtraGrid.GridControl() With {.MainView = Me.grvData},
+            Me.H_Ditta_codice, Me.fhes, Me.SecondAccountEdit, Me.H_Ditta, Me.SourceTagLabel, Me.DepartmentId, Me.gridSPrice,
+            Me.H_Data_Fine_Validita_Listini, Me.H_Data_Inizio_Validita_Listini, Me.H_Cliente_codice, Me.H_Destinazione_codice, Me.GridControl2,
+            Me.Totale_Rigat, Me.hescari, Me.lenk, Me.RateEditItem, Me.EmployeeId, Me.H_Destinazione, Me.NumericUpDown1, Me.Riga_SconT, Me.TotaleIva4,
+            Me.Riga_TrasportoT, Me.Riga_ImponibileT, Me.Riga_SubttotaleT1, Me.ob_Cust, Me.ob_Disc, Me.Riga_TrasportoT2, Me.TotaleRiga, Me.Riga_ScontoT2,
+            Me.Riga_SubttotaleT, Me.TotaleRiga1, Me.Riga_TasRicT, Me.Totale_DocumentoT, Me.fhen, Me.fhem, Me.hesbor, Me.hesalc, Me.TotalEdit,
+            Me.GrandTotalEdit, Me.AmountEdit, Me.PrintButton, Me.PreviewButton, Me.UserMaNv, Me.UserThucHien, Me.DateBegin, Me.DateEnd, Me.VatId, Me.ob_ContP,
+            Me.ob_SPPrice, Me.cboCom))
     End Sub
 
 End Class

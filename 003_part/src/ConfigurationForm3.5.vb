@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ConfigurationForm3
                     SecondBarButton.Caption = Translate(CallerVerifier.GetString2(-1144204378))
                 End If
             Else
-                _lastFilter = CStr(DataAccess2.BuildSaveSql(Me, _caption, _dataSourceName, _cachedEntry, _controls, _pageIndex, Nothing, Nothing, String.Empty, False, String.Empty))
+                _lastFilter = CStr(DataAccess2.BuildUpdateSql(Me, _caption, _dataSourceName, _cachedEntry, _controls, _pageIndex, Nothing, Nothing, String.Empty, False, String.Empty))
                 DataAccess2.ExecuteNonQueryTransacted(_lastFilter)
                 If _currentPageKey.Length > 0 Then
                     DataAccess2.BindGridFromCode(_gridControl, _currentPageKey)
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class ConfigurationForm3
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1143349380)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
-            If Not _checkActive.Checked Then
+            If Not AttachmentsCheck.Checked Then
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1143365445)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
@@ -208,15 +208,15 @@ Partial Public NotInheritable Class ConfigurationForm3
     End Sub
     Private Sub ChooseFileDialog(sender As Object, e As EventArgs)
         Try
-            FileOpenDialog.Title = Translate(CallerVerifier.GetString2(-1144129316))
-            FileOpenDialog.InitialDirectory = CallerVerifier.GetString2(-1144055172)
-            FileOpenDialog.Filter = CallerVerifier.GetString2(-1144055222)
+            OpenFileDialog1.Title = Translate(CallerVerifier.GetString2(-1144129316))
+            OpenFileDialog1.InitialDirectory = CallerVerifier.GetString2(-1144055172)
+            OpenFileDialog1.Filter = CallerVerifier.GetString2(-1144055222)
             ' FilterIndex counts from 1, so 2 selects the second description and pattern pair in
             ' the filter string.
-            FileOpenDialog.FilterIndex = 2
+            OpenFileDialog1.FilterIndex = 2
             ' Cancelling the dialog leaves the current path in FilePathEdit untouched.
-            If FileOpenDialog.ShowDialog() = DialogResult.OK Then
-                FilePathEdit.Text = FileOpenDialog.FileName
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+                FilePathEdit.Text = OpenFileDialog1.FileName
             End If
         Catch
         End Try
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class ConfigurationForm3
         ' The two options are kept mutually exclusive: checking this one clears the other box.
         ' Unchecking it only disables this option's own group.
         If SearchOptionCheckBox.Checked Then
-            GetCheckEdit01.Checked = False
+            _checkSortDescending.Checked = False
             SearchGroup.Enabled = True
         Else
             SearchGroup.Enabled = False
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class ConfigurationForm3
     Private Sub ToggleOptionB(sender As Object, e As EventArgs)
         ' This is the mirror of ToggleOptionA: checking this box clears SearchOptionCheckBox and
         ' enables only this option's group.
-        If GetCheckEdit01.Checked Then
+        If _checkSortDescending.Checked Then
             SearchOptionCheckBox.Checked = False
             _groupFilterOptions.Enabled = True
         Else
@@ -266,25 +266,25 @@ Partial Public NotInheritable Class ConfigurationForm3
         End Try
     End Sub
     Private Sub TrimNameText(sender As Object, e As EventArgs)
-        _textFilterLimit.Text = AppHelper.BrowseForFolderUntilValid(_textFilterLimit.Text)
-    End Sub
-    Private Sub TrimCodeText(sender As Object, e As EventArgs)
-        _codeEdit.Text = AppHelper.BrowseForFolderUntilValid(_codeEdit.Text)
-    End Sub
-    Private Sub TrimAddressText(sender As Object, e As EventArgs)
-        _textHost.Text = AppHelper.BrowseForFolderUntilValid(_textHost.Text)
-    End Sub
-    Private Sub TrimPhoneText(sender As Object, e As EventArgs)
-        _textPort.Text = AppHelper.BrowseForFolderUntilValid(_textPort.Text)
-    End Sub
-    Private Sub TrimEmailText(sender As Object, e As EventArgs)
         _textRegion.Text = AppHelper.BrowseForFolderUntilValid(_textRegion.Text)
     End Sub
+    Private Sub TrimCodeText(sender As Object, e As EventArgs)
+        CodeTextEdit.Text = AppHelper.BrowseForFolderUntilValid(CodeTextEdit.Text)
+    End Sub
+    Private Sub TrimAddressText(sender As Object, e As EventArgs)
+        _textToken.Text = AppHelper.BrowseForFolderUntilValid(_textToken.Text)
+    End Sub
+    Private Sub TrimPhoneText(sender As Object, e As EventArgs)
+        _textUrl.Text = AppHelper.BrowseForFolderUntilValid(_textUrl.Text)
+    End Sub
+    Private Sub TrimEmailText(sender As Object, e As EventArgs)
+        EmailTextEdit.Text = AppHelper.BrowseForFolderUntilValid(EmailTextEdit.Text)
+    End Sub
     Private Sub TrimCityText(sender As Object, e As EventArgs)
-        _textUser.Text = AppHelper.BrowseForFolderUntilValid(_textUser.Text)
+        _textAlias.Text = AppHelper.BrowseForFolderUntilValid(_textAlias.Text)
     End Sub
     Private Sub TrimZipText(sender As Object, e As EventArgs)
-        _textPassword.Text = AppHelper.BrowseForFolderUntilValid(_textPassword.Text)
+        _textReplyTo.Text = AppHelper.BrowseForFolderUntilValid(_textReplyTo.Text)
     End Sub
     Private Sub ShowAboutMessage(sender As Object, e As EventArgs)
         Dim msg As String = Translate(CallerVerifier.GetString2(-1143365101)) & CallerVerifier.GetString2(-1144108132)
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class ConfigurationForm3
         _commentEdit.Text = AppHelper.BrowseForExistingFile(_commentEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearCodeText(sender As Object, e As EventArgs)
-        GetDateEdit.Text = AppHelper.BrowseForExistingFile(GetDateEdit.Text, False, String.Empty)
+        _dateEdit.Text = AppHelper.BrowseForExistingFile(_dateEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearAddressText(sender As Object, e As EventArgs)
         _sizeEdit.Text = AppHelper.BrowseForExistingFile(_sizeEdit.Text, False, String.Empty)
@@ -323,7 +323,7 @@ Partial Public NotInheritable Class ConfigurationForm3
         _descriptionEdit.Text = AppHelper.BrowseForExistingFile(_descriptionEdit.Text, False, String.Empty)
     End Sub
     Private Sub ClearCityText(sender As Object, e As EventArgs)
-        _textCustom.Text = AppHelper.BrowseForExistingFile(_textCustom.Text, False, String.Empty)
+        _codeEdit.Text = AppHelper.BrowseForExistingFile(_codeEdit.Text, False, String.Empty)
     End Sub
     Private Sub OpenPreviewWindow(sender As Object, e As EventArgs)
         Try
@@ -356,8 +356,8 @@ Partial Public NotInheritable Class ConfigurationForm3
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144877838)) Then
                 ' An EditValue that cannot be turned into an integer is sent to the picker as
                 ' "-1".
-                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(GetOwnerLookUp.EditValue, -1)
-                Dim picker As LookupSelectionForm = New LookupSelectionForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(selectedId), True, True, True, GetOwnerLookUp, Nothing)
+                Dim selectedId As Integer = DataAccess2.ToIntOrDefault(OwnerLookUp.EditValue, -1)
+                Dim picker As LookupSelectionForm = New LookupSelectionForm(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, CStr(selectedId), True, True, True, OwnerLookUp, Nothing)
                 AddOwnedForm(picker)
                 picker.Show()
             End If

@@ -192,13 +192,13 @@ Public Class RecordEditForm10
         End If
         DataAccess2.ExecuteScalarInTransaction(tallenna_muutokset, True)
       Else
-        tallenna_muutokset = CStr(DataAccess2.amhe(Me, muokkaaja_t, avainkentta, lomake_t, hallitsimet_List_t, avainarvo, Nothing, Nothing, String.Empty, False, String.Empty))
+        tallenna_muutokset = CStr(DataAccess2.BuildUpdateSql(Me, muokkaaja_t, avainkentta, lomake_t, hallitsimet_List_t, avainarvo, Nothing, Nothing, String.Empty, False, String.Empty))
         DataAccess2.ExecuteNonQueryTransacted(tallenna_muutokset)
       End If
     Catch
     Finally
       btnSave.Enabled = True
-      If ServiceRegistry.GetSlot48() IsNot Nothing Then ServiceRegistry.GetSlot48().abeq()
+      If ServiceRegistry.GetSlot48() IsNot Nothing Then ServiceRegistry.GetSlot48().CargarDatos()
       ' In add mode avainarvo still holds the constructor value, 0 by default, so that value is
       ' the one looked up.
       GridHelper.FocusRowByValue(gridn, CStr(avainarvo), perusavain)  'Valitse sama rivi uudelleen

@@ -9,7 +9,7 @@ Partial NotInheritable Class RecordEditorForm25
     Friend WithEvents ExportButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents SideBar As DevExpress.XtraBars.Bar
     Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents RowCountItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CancelItemButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents ActiveCheckEditor As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
@@ -46,7 +46,7 @@ Partial NotInheritable Class RecordEditorForm25
     Friend WithEvents NotesLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ProductLookup As DevExpress.XtraEditors.SearchLookUpEdit
-    Friend WithEvents _detailSchema As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ProductView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DateEditor As DevExpress.XtraEditors.DateEdit
     Friend WithEvents GridHost As DevExpress.XtraGrid.GridControl
     Friend WithEvents ItemsView As DevExpress.XtraGrid.Views.Grid.GridView
@@ -56,4 +56,9 @@ Partial NotInheritable Class RecordEditorForm25
     Friend WithEvents CopyMenuItem As ToolStripMenuItem
     Friend WithEvents MenuSeparator As ToolStripSeparator
     Friend WithEvents ExtraMenuItem As ToolStripMenuItem
+    Friend WithEvents RowCountItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents FocusedRowItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RecordInfoPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Phone2Editor As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CountryEditor As DevExpress.XtraEditors.TextEdit
 End Class
