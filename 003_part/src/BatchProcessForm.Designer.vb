@@ -45,13 +45,13 @@ Partial NotInheritable Class BatchProcessForm
         Me.ThemeChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.ThemeLabel = New DevExpress.XtraEditors.LabelControl()
         Me.PathLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetDateFormatEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PathEdit = New DevExpress.XtraEditors.TextEdit()
         Me.AdvancedLabel = New DevExpress.XtraEditors.LabelControl()
         Me.ServerNameEdit = New DevExpress.XtraEditors.TextEdit()
         Me.ProfileChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.ProfileLabel = New DevExpress.XtraEditors.LabelControl()
         Me.NoteLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetDocumentEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.PortEdit = New DevExpress.XtraEditors.TextEdit()
         Me.PortLabel = New DevExpress.XtraEditors.LabelControl()
         Me.UserLabel = New DevExpress.XtraEditors.LabelControl()
         Me.UserEdit = New DevExpress.XtraEditors.TextEdit()
@@ -64,14 +64,14 @@ Partial NotInheritable Class BatchProcessForm
         Me.LanguageChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.LanguageLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TitleLabel = New DevExpress.XtraEditors.LabelControl()
-        Me.GetProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
+        Me.ProgressBar = New DevExpress.XtraEditors.ProgressBarControl()
         Me.GeneralGroup = New DevExpress.XtraEditors.GroupControl()
         Me.ArchiveCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.SecondaryChoiceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.TertiaryChoice = New DevExpress.XtraEditors.LookUpEdit()
         Me.ChoiceLabel = New DevExpress.XtraEditors.LabelControl()
         Me.SecondaryChoice = New DevExpress.XtraEditors.LookUpEdit()
-        Me.GetCancelButton = New DevExpress.XtraEditors.SimpleButton()
+        Me.CancelButton = New DevExpress.XtraEditors.SimpleButton()
         Me.EnableCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.StartDateEdit = New DevExpress.XtraEditors.DateEdit()
         Me.StartDateLabel = New DevExpress.XtraEditors.LabelControl()
@@ -91,10 +91,10 @@ Partial NotInheritable Class BatchProcessForm
         CType(Me.LocaleChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TimeZoneChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ThemeChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetDateFormatEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PathEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ServerNameEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ProfileChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetDocumentEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PortEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UserEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LoggingCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.VerboseCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -102,7 +102,7 @@ Partial NotInheritable Class BatchProcessForm
         CType(Me.EndDateEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RegionChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LanguageChoice.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GetProgressBar.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ProgressBar.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GeneralGroup, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GeneralGroup.SuspendLayout()
         CType(Me.ArchiveCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -125,7 +125,7 @@ Partial NotInheritable Class BatchProcessForm
         Me.FirstTabPage.Controls.Add(Me.CompressCheck)
         Me.FirstTabPage.Controls.Add(Me.AdvancedGroup)
         Me.FirstTabPage.Controls.Add(Me.TitleLabel)
-        Me.FirstTabPage.Controls.Add(Me.GetProgressBar)
+        Me.FirstTabPage.Controls.Add(Me.ProgressBar)
         Me.FirstTabPage.Controls.Add(Me.GeneralGroup)
         Me.FirstTabPage.Name = CallerVerifier.GetString2(-1143172386)
         Me.FirstTabPage.Size = New System.Drawing.Size(968, 339)
@@ -221,13 +221,13 @@ Partial NotInheritable Class BatchProcessForm
         Me.AdvancedGroup.Controls.Add(Me.ThemeChoice)
         Me.AdvancedGroup.Controls.Add(Me.ThemeLabel)
         Me.AdvancedGroup.Controls.Add(Me.PathLabel)
-        Me.AdvancedGroup.Controls.Add(Me.GetDateFormatEdit)
+        Me.AdvancedGroup.Controls.Add(Me.PathEdit)
         Me.AdvancedGroup.Controls.Add(Me.AdvancedLabel)
         Me.AdvancedGroup.Controls.Add(Me.ServerNameEdit)
         Me.AdvancedGroup.Controls.Add(Me.ProfileChoice)
         Me.AdvancedGroup.Controls.Add(Me.ProfileLabel)
         Me.AdvancedGroup.Controls.Add(Me.NoteLabel)
-        Me.AdvancedGroup.Controls.Add(Me.GetDocumentEdit)
+        Me.AdvancedGroup.Controls.Add(Me.PortEdit)
         Me.AdvancedGroup.Controls.Add(Me.PortLabel)
         Me.AdvancedGroup.Controls.Add(Me.UserLabel)
         Me.AdvancedGroup.Controls.Add(Me.UserEdit)
@@ -331,11 +331,11 @@ Partial NotInheritable Class BatchProcessForm
         '
         'PathEdit
         '
-        Me.GetDateFormatEdit.Location = New System.Drawing.Point(399, 153)
-        Me.GetDateFormatEdit.Name = CallerVerifier.GetString2(-1144904570)
-        Me.GetDateFormatEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetDateFormatEdit.Size = New System.Drawing.Size(98, 20)
-        Me.GetDateFormatEdit.TabIndex = 527
+        Me.PathEdit.Location = New System.Drawing.Point(399, 153)
+        Me.PathEdit.Name = CallerVerifier.GetString2(-1144904570)
+        Me.PathEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.PathEdit.Size = New System.Drawing.Size(98, 20)
+        Me.PathEdit.TabIndex = 527
         '
         'AdvancedLabel
         '
@@ -393,11 +393,11 @@ Partial NotInheritable Class BatchProcessForm
         '
         'PortEdit
         '
-        Me.GetDocumentEdit.Location = New System.Drawing.Point(425, 26)
-        Me.GetDocumentEdit.Name = CallerVerifier.GetString2(-1143171445)
-        Me.GetDocumentEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetDocumentEdit.Size = New System.Drawing.Size(72, 20)
-        Me.GetDocumentEdit.TabIndex = 521
+        Me.PortEdit.Location = New System.Drawing.Point(425, 26)
+        Me.PortEdit.Name = CallerVerifier.GetString2(-1143171445)
+        Me.PortEdit.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.PortEdit.Size = New System.Drawing.Size(72, 20)
+        Me.PortEdit.TabIndex = 521
         '
         'PortLabel
         '
@@ -545,14 +545,14 @@ Partial NotInheritable Class BatchProcessForm
         '
         'ProgressBar
         '
-        Me.GetProgressBar.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.ProgressBar.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GetProgressBar.Location = New System.Drawing.Point(3, 307)
-        Me.GetProgressBar.Name = CallerVerifier.GetString2(-1144059274)
-        Me.GetProgressBar.Properties.ShowTitle = True
-        Me.GetProgressBar.Properties.Step = 1
-        Me.GetProgressBar.Size = New System.Drawing.Size(958, 25)
-        Me.GetProgressBar.TabIndex = 517
+        Me.ProgressBar.Location = New System.Drawing.Point(3, 307)
+        Me.ProgressBar.Name = CallerVerifier.GetString2(-1144059274)
+        Me.ProgressBar.Properties.ShowTitle = True
+        Me.ProgressBar.Properties.Step = 1
+        Me.ProgressBar.Size = New System.Drawing.Size(958, 25)
+        Me.ProgressBar.TabIndex = 517
         '
         'GeneralGroup
         '
@@ -561,7 +561,7 @@ Partial NotInheritable Class BatchProcessForm
         Me.GeneralGroup.Controls.Add(Me.TertiaryChoice)
         Me.GeneralGroup.Controls.Add(Me.ChoiceLabel)
         Me.GeneralGroup.Controls.Add(Me.SecondaryChoice)
-        Me.GeneralGroup.Controls.Add(Me.GetCancelButton)
+        Me.GeneralGroup.Controls.Add(Me.CancelButton)
         Me.GeneralGroup.Controls.Add(Me.EnableCheck)
         Me.GeneralGroup.Controls.Add(Me.StartDateEdit)
         Me.GeneralGroup.Controls.Add(Me.StartDateLabel)
@@ -633,15 +633,15 @@ Partial NotInheritable Class BatchProcessForm
         '
         'CancelButton
         '
-        Me.GetCancelButton.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetCancelButton.Appearance.Options.UseFont = True
-        Me.GetCancelButton.ImageOptions.Image = ImageResources.GetBitmap092()
-        Me.GetCancelButton.Location = New System.Drawing.Point(8, 191)
-        Me.GetCancelButton.Name = CallerVerifier.GetString2(-1144342880)
-        Me.GetCancelButton.Size = New System.Drawing.Size(198, 33)
-        Me.GetCancelButton.TabIndex = 309
-        Me.GetCancelButton.Text = CallerVerifier.GetString2(-1143170968)
-        Me.GetCancelButton.Visible = False
+        Me.CancelButton.Appearance.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.CancelButton.Appearance.Options.UseFont = True
+        Me.CancelButton.ImageOptions.Image = ImageResources.GetBitmap092()
+        Me.CancelButton.Location = New System.Drawing.Point(8, 191)
+        Me.CancelButton.Name = CallerVerifier.GetString2(-1144342880)
+        Me.CancelButton.Size = New System.Drawing.Size(198, 33)
+        Me.CancelButton.TabIndex = 309
+        Me.CancelButton.Text = CallerVerifier.GetString2(-1143170968)
+        Me.CancelButton.Visible = False
         '
         'EnableCheck
         '
@@ -770,10 +770,10 @@ Partial NotInheritable Class BatchProcessForm
         CType(Me.LocaleChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TimeZoneChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ThemeChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetDateFormatEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PathEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ServerNameEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProfileChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetDocumentEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PortEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.UserEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LoggingCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.VerboseCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -781,7 +781,7 @@ Partial NotInheritable Class BatchProcessForm
         CType(Me.EndDateEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RegionChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LanguageChoice.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GetProgressBar.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ProgressBar.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GeneralGroup, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GeneralGroup.ResumeLayout(False)
         Me.GeneralGroup.PerformLayout()
@@ -819,13 +819,13 @@ Partial NotInheritable Class BatchProcessForm
     Friend WithEvents ThemeChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ThemeLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PathLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetDateFormatEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PathEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents AdvancedLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ServerNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ProfileChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ProfileLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetDocumentEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PortEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents PortLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents UserLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents UserEdit As DevExpress.XtraEditors.TextEdit
@@ -838,14 +838,14 @@ Partial NotInheritable Class BatchProcessForm
     Friend WithEvents LanguageChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LanguageLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TitleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents ProgressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents GeneralGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ArchiveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents SecondaryChoiceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TertiaryChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents ChoiceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SecondaryChoice As DevExpress.XtraEditors.LookUpEdit
-    Friend Shadows WithEvents GetCancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend Shadows WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents EnableCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents StartDateLabel As DevExpress.XtraEditors.LabelControl

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class BatchProcessForm
     Friend WithEvents OptionCheck2 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents SettingsGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents FirstTextLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GetFilePathsEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FirstText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SettingsChoice As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents SettingsChoiceLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SecondTextLabel As DevExpress.XtraEditors.LabelControl

@@ -1,8 +1,8 @@
 Partial Public NotInheritable Class CodeGridForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents GetRateEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents GetDownloadIdEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _noteText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _ownerText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _searchText As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _unitLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _currencyLabel As DevExpress.XtraEditors.LabelControl

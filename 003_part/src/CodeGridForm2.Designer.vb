@@ -60,10 +60,10 @@ Partial NotInheritable Class CodeGridForm2
         Me.SpinOne = New DevExpress.XtraEditors.SpinEdit()
         Me.ButtonOne = New DevExpress.XtraEditors.SimpleButton()
         Me.GroupTwo = New DevExpress.XtraEditors.GroupControl()
-        Me.GetDataGrid = New DevExpress.XtraGrid.GridControl()
+        Me.DataGrid2 = New DevExpress.XtraGrid.GridControl()
         Me.ContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.MenuItemOne = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetDataGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.DataGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.ButtonTwo = New DevExpress.XtraEditors.SimpleButton()
         Me.ButtonThree = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.GroupOne, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -98,9 +98,9 @@ Partial NotInheritable Class CodeGridForm2
         CType(Me.SpinOne.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GroupTwo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupTwo.SuspendLayout()
-        CType(Me.GetDataGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenu.SuspendLayout()
-        CType(Me.GetDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupOne
@@ -730,7 +730,7 @@ Partial NotInheritable Class CodeGridForm2
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.GroupTwo.AppearanceCaption.ForeColor = System.Drawing.Color.Red
         Me.GroupTwo.AppearanceCaption.Options.UseForeColor = True
-        Me.GroupTwo.Controls.Add(Me.GetDataGrid)
+        Me.GroupTwo.Controls.Add(Me.DataGrid2)
         Me.GroupTwo.Location = New System.Drawing.Point(2, 267)
         Me.GroupTwo.Name = CallerVerifier.GetString2(-1144004115)
         Me.GroupTwo.Size = New System.Drawing.Size(980, 335)
@@ -739,16 +739,16 @@ Partial NotInheritable Class CodeGridForm2
         '
         'DataGrid2
         '
-        Me.GetDataGrid.ContextMenuStrip = Me.ContextMenu
-        Me.GetDataGrid.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetDataGrid.EmbeddedNavigator.Buttons.Remove.Visible = False
-        Me.GetDataGrid.Location = New System.Drawing.Point(2, 23)
-        Me.GetDataGrid.MainView = Me.GetDataGridView
-        Me.GetDataGrid.Name = CallerVerifier.GetString2(-1144058852)
-        Me.GetDataGrid.Size = New System.Drawing.Size(976, 310)
-        Me.GetDataGrid.TabIndex = 14
-        Me.GetDataGrid.UseEmbeddedNavigator = True
-        Me.GetDataGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GetDataGridView})
+        Me.DataGrid2.ContextMenuStrip = Me.ContextMenu
+        Me.DataGrid2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGrid2.EmbeddedNavigator.Buttons.Remove.Visible = False
+        Me.DataGrid2.Location = New System.Drawing.Point(2, 23)
+        Me.DataGrid2.MainView = Me.DataGridView
+        Me.DataGrid2.Name = CallerVerifier.GetString2(-1144058852)
+        Me.DataGrid2.Size = New System.Drawing.Size(976, 310)
+        Me.DataGrid2.TabIndex = 14
+        Me.DataGrid2.UseEmbeddedNavigator = True
+        Me.DataGrid2.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.DataGridView})
         '
         'ContextMenu
         '
@@ -765,27 +765,27 @@ Partial NotInheritable Class CodeGridForm2
         '
         'DataGridView
         '
-        Me.GetDataGridView.Appearance.GroupRow.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetDataGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
-        Me.GetDataGridView.Appearance.GroupRow.Options.UseFont = True
-        Me.GetDataGridView.Appearance.GroupRow.Options.UseForeColor = True
-        Me.GetDataGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetDataGridView.Appearance.HeaderPanel.Options.UseFont = True
-        Me.GetDataGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
-        Me.GetDataGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-        Me.GetDataGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
-        Me.GetDataGridView.Appearance.Row.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
-        Me.GetDataGridView.Appearance.Row.Options.UseFont = True
-        Me.GetDataGridView.ColumnPanelRowHeight = 50
-        Me.GetDataGridView.GridControl = Me.GetDataGrid
-        Me.GetDataGridView.Name = CallerVerifier.GetString2(-1144057057)
-        Me.GetDataGridView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetDataGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
-        Me.GetDataGridView.OptionsBehavior.Editable = False
-        Me.GetDataGridView.OptionsNavigation.EnterMoveNextColumn = True
-        Me.GetDataGridView.OptionsSelection.MultiSelect = True
-        Me.GetDataGridView.OptionsView.RowAutoHeight = True
-        Me.GetDataGridView.OptionsView.ShowGroupPanel = False
+        Me.DataGridView.Appearance.GroupRow.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.DataGridView.Appearance.GroupRow.ForeColor = System.Drawing.Color.Blue
+        Me.DataGridView.Appearance.GroupRow.Options.UseFont = True
+        Me.DataGridView.Appearance.GroupRow.Options.UseForeColor = True
+        Me.DataGridView.Appearance.HeaderPanel.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 6.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.DataGridView.Appearance.HeaderPanel.Options.UseFont = True
+        Me.DataGridView.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.DataGridView.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.DataGridView.Appearance.HeaderPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.DataGridView.Appearance.Row.Font = New System.Drawing.Font(CallerVerifier.GetString2(-1144102588), 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(161, Byte))
+        Me.DataGridView.Appearance.Row.Options.UseFont = True
+        Me.DataGridView.ColumnPanelRowHeight = 50
+        Me.DataGridView.GridControl = Me.DataGrid2
+        Me.DataGridView.Name = CallerVerifier.GetString2(-1144057057)
+        Me.DataGridView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.DataGridView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
+        Me.DataGridView.OptionsBehavior.Editable = False
+        Me.DataGridView.OptionsNavigation.EnterMoveNextColumn = True
+        Me.DataGridView.OptionsSelection.MultiSelect = True
+        Me.DataGridView.OptionsView.RowAutoHeight = True
+        Me.DataGridView.OptionsView.ShowGroupPanel = False
         '
         'ButtonTwo
         '
@@ -858,9 +858,9 @@ Partial NotInheritable Class CodeGridForm2
         CType(Me.SpinOne.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GroupTwo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupTwo.ResumeLayout(False)
-        CType(Me.GetDataGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGrid2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu.ResumeLayout(False)
-        CType(Me.GetDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
         ' Controls that the code of the other pieces uses and no designer piece creates, and a button
@@ -877,8 +877,8 @@ Partial NotInheritable Class CodeGridForm2
     Friend WithEvents LookupThree As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LabelFour As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GroupTwo As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents GetDataGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GetDataGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DataGrid2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DataGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents ButtonOne As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelFive As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextOne As DevExpress.XtraEditors.TextEdit

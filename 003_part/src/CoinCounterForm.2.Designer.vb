@@ -40,11 +40,11 @@ Partial Public NotInheritable Class CoinCounterForm
     Friend WithEvents Button19 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button20 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents pictureEdit10 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit10 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit10 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button21 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button22 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents pictureEdit11 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SpinEdit11 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spinEdit11 As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents Button23 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents tenCentMinusButton As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -1,11 +1,11 @@
 Partial Public NotInheritable Class ConfigurationEditForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents CodeTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _titleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _documentTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _refreshButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents CodeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _shipmentTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _shipmentLabel As DevExpress.XtraEditors.LabelControl
 
     Private Sub SaveViewSettings()

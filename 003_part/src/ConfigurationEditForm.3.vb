@@ -13,22 +13,22 @@ Partial Public NotInheritable Class ConfigurationEditForm
     Private Sub ClearInputs()
         Try
             CodeEdit.Text = String.Empty
-            LictypeCb.Text = String.Empty
-            TxtSqlPassword.Text = String.Empty
+            NameEdit.Text = String.Empty
+            InfoTextEdit.Text = String.Empty
             DescriptionMemoEdit.Text = String.Empty
             RemarksMemoEdit.Text = String.Empty
-            TxtCrmNotification.Text = String.Empty
-            KolonAdı2.Text = String.Empty
+            ValueTextEdit1.Text = String.Empty
+            ValueTextEdit2.Text = String.Empty
             NoteMemoEdit.Text = String.Empty
-            TxtLicenseNo.Text = FormLauncher.ConnectionLabel
+            AccountEdit.Text = FormLauncher.ConnectionLabel
             DefaultTextEdit.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142981220))
             NumberTextEdit1.Text = CallerVerifier.GetString2(-1144104199)
             NumberTextEdit2.Text = CallerVerifier.GetString2(-1144099316)
             ' The lookups are set to DBNull.Value so that ApplyDefaultValues checks them with no
             ' value carried over from an earlier record.
             IncentiveLookUpEdit.EditValue = DBNull.Value
-            CrmFirmId.EditValue = DBNull.Value
-            LookUpEdit1.EditValue = DBNull.Value
+            OvertimeLookUpEdit.EditValue = DBNull.Value
+            CategoryLookUpEdit.EditValue = DBNull.Value
             ' When slot 106 is empty, the saved file supplies the values. LoadFromFile calls
             ' ApplyDefaultValues itself, but only if it gets a non-empty path.
             If ServiceRegistry.GetSlot106() Is Nothing Then
@@ -46,27 +46,27 @@ Partial Public NotInheritable Class ConfigurationEditForm
     ''' </summary>
     Private Sub ApplyDefaultValues()
         Try
-            If Not GridHelper.ValidateLookUpEdit(CmbDatabaseLayer, String.Empty, False, False) Then CmbDatabaseLayer.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
-            If Not GridHelper.ValidateLookUpEdit(CrmFirmId, String.Empty, False, False) Then CrmFirmId.EditValue = 1
+            If Not GridHelper.ValidateLookUpEdit(ScheduleLookUpEdit, String.Empty, False, False) Then ScheduleLookUpEdit.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
+            If Not GridHelper.ValidateLookUpEdit(OvertimeLookUpEdit, String.Empty, False, False) Then OvertimeLookUpEdit.EditValue = 1
             ' Shift and Employee are always overwritten from settings, including values just read
             ' from the XML file.
             GridHelper.SetLookUpEditValue(ShiftLookUpEdit, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty), False)
-            GridHelper.SetLookUpEditValue(CmbApplicationLayer, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390300), String.Empty), False)
+            GridHelper.SetLookUpEditValue(EmployeeLookUpEdit, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390300), String.Empty), False)
 
             ' A mask stored in settings takes precedence over MainMenuHelper.ApplicationPath. When
             ' both are empty, the existing mask stays unchanged.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty) <> String.Empty Then
-                TxtLicenseNo.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
-                TxtLicenseNo.Properties.Mask.MaskType = MaskType.Simple
+                AccountEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
+                AccountEdit.Properties.Mask.MaskType = MaskType.Simple
             ElseIf MainMenuHelper.ApplicationPath.Length > 0 Then
-                TxtLicenseNo.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
-                TxtLicenseNo.Properties.Mask.MaskType = MaskType.Simple
+                AccountEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
+                AccountEdit.Properties.Mask.MaskType = MaskType.Simple
             End If
             ' This runs after LoadFromFile has set StatusLookUpEdit, so the second list item
             ' replaces the status read from the file.
             StatusLookUpEdit.ItemIndex = 1
 
-            If Not GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then LookUpEdit1.EditValue = ProcessingState.SecondaryRecord.DefaultId
+            If Not GridHelper.ValidateLookUpEdit(CategoryLookUpEdit, String.Empty, False, False) Then CategoryLookUpEdit.EditValue = ProcessingState.SecondaryRecord.DefaultId
         Catch
         End Try
     End Sub
@@ -83,25 +83,25 @@ Partial Public NotInheritable Class ConfigurationEditForm
             ParentLookUpEdit.Tag = CallerVerifier.GetString2(-1142981312) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144339634), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1142980867)
             GridHelper.BindLookUpFromFile(ParentLookUpEdit, ParentLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144118419), CallerVerifier.GetString2(-1144246835), False, 12)
 
-            CmbDatabaseLayer.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
+            ScheduleLookUpEdit.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144910318)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909898)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1144909955)) & CallerVerifier.GetString2(-1144909988)
             ' Schedule and Overtime pass the same second file argument and differ only in their
             ' Tag text.
-            GridHelper.BindLookUpFromFile(CmbDatabaseLayer, CmbDatabaseLayer.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(ScheduleLookUpEdit, ScheduleLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
             IncentiveLookUpEdit.Tag = CallerVerifier.GetString2(-1142980900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144243928), False) & CallerVerifier.GetString2(-1142980618)
             GridHelper.BindLookUpFromFile(IncentiveLookUpEdit, IncentiveLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144234784), CallerVerifier.GetString2(-1144118350), False, 12)
 
-            CrmFirmId.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144912319)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980679)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980684)) & CallerVerifier.GetString2(-1142980707) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980749)) & CallerVerifier.GetString2(-1142980794)
-            GridHelper.BindLookUpFromFile(CrmFirmId, CrmFirmId.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
+            OvertimeLookUpEdit.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144912319)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980679)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980684)) & CallerVerifier.GetString2(-1142980707) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980749)) & CallerVerifier.GetString2(-1142980794)
+            GridHelper.BindLookUpFromFile(OvertimeLookUpEdit, OvertimeLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
 
             ShiftLookUpEdit.Tag = CallerVerifier.GetString2(-1144907298) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144325673), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144242989)
             GridHelper.BindLookUpFromFile(ShiftLookUpEdit, ShiftLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144258376), CallerVerifier.GetString2(-1144246835), False, 12)
 
-            CmbApplicationLayer.Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
-            GridHelper.BindLookUpFromFile(CmbApplicationLayer, CmbApplicationLayer.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
+            EmployeeLookUpEdit.Tag = CallerVerifier.GetString2(-1144907435) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144390221), CallerVerifier.GetString2(-1144255662), False) & CallerVerifier.GetString2(-1144907100)
+            GridHelper.BindLookUpFromFile(EmployeeLookUpEdit, EmployeeLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144907117), CallerVerifier.GetString2(-1144246835), False, 12)
 
-            LookUpEdit1.Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
-            GridHelper.BindLookUpFromFile(LookUpEdit1, LookUpEdit1.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
+            CategoryLookUpEdit.Tag = CallerVerifier.GetString2(-1142980780) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144340747), String.Empty, False) & CallerVerifier.GetString2(-1144340821)
+            GridHelper.BindLookUpFromFile(CategoryLookUpEdit, CategoryLookUpEdit.Tag, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144340575), String.Empty, False, 12)
         Catch ex As Exception
             ' A binding failure shows a 10000 ms (10 s) alert, and any lists after the failing one
             ' stay unbound.
@@ -144,11 +144,11 @@ Partial Public NotInheritable Class ConfigurationEditForm
             Catch
             End Try
             Try
-                CmbDatabaseLayer.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1142981192)).Value)
+                ScheduleLookUpEdit.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1142981192)).Value)
             Catch
             End Try
             Try
-                CrmFirmId.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1142981233)).Value)
+                OvertimeLookUpEdit.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1142981233)).Value)
             Catch
             End Try
 
@@ -179,11 +179,11 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
 
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty) <> String.Empty Then
-                TxtLicenseNo.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
-                TxtLicenseNo.Properties.Mask.MaskType = MaskType.Simple
+                AccountEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1142981275), String.Empty)
+                AccountEdit.Properties.Mask.MaskType = MaskType.Simple
             ElseIf MainMenuHelper.ApplicationPath.Length > 0 Then
-                TxtLicenseNo.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
-                TxtLicenseNo.Properties.Mask.MaskType = MaskType.Simple
+                AccountEdit.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144032423) & MainMenuHelper.ApplicationPath
+                AccountEdit.Properties.Mask.MaskType = MaskType.Simple
             End If
 
             ' Lists must be bound before ClearInputs or LoadRecord set their values.
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 ClearInputs()
                 CodeEdit.EditValue = GenerateNextNumber()
             Else
-                Panel1.Visible = False
+                OptionsGroupControl.Visible = False
                 ' An existing record's code cannot be edited, only the other fields.
                 CodeEdit.Properties.ReadOnly = True
                 SaveButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144204378))
@@ -222,9 +222,9 @@ Partial Public NotInheritable Class ConfigurationEditForm
         Try
             ' Or evaluates both checks even when the first is already True.
             If DataImportHelper.IsReadOnlyMode() Or WinScpTransfer.DefaultSettings.AccessMode = 2 Then
-                Button3.Enabled = False
-                Button2.Enabled = False
-                Button1.Enabled = False
+                ActionButton1.Enabled = False
+                ActionButton2.Enabled = False
+                ActionButton3.Enabled = False
             End If
         Catch
         End Try
@@ -262,27 +262,27 @@ Partial Public NotInheritable Class ConfigurationEditForm
                     ' Only the first row is read, and any further rows are ignored.
                     reader.Read()
                     CodeEdit.Text = reader.Item(CallerVerifier.GetString2(-1144124964))
-                    LictypeCb.Text = reader.Item(CallerVerifier.GetString2(-1144102463))
+                    NameEdit.Text = reader.Item(CallerVerifier.GetString2(-1144102463))
                     ' The window title becomes the prefix plus the loaded name, replacing any
                     ' title set earlier.
-                    Text = CallerVerifier.GetString2(-1142996405) & LictypeCb.Text
+                    Text = CallerVerifier.GetString2(-1142996405) & NameEdit.Text
                     NoteMemoEdit.Text = reader.Item(CallerVerifier.GetString2(-1144489263))
                     DescriptionMemoEdit.Text = reader.Item(CallerVerifier.GetString2(-1142996400))
                     RemarksMemoEdit.Text = reader.Item(CallerVerifier.GetString2(-1142996441))
-                    TxtCrmNotification.Text = reader.Item(CallerVerifier.GetString2(-1142996425))
-                    KolonAdı2.Text = reader.Item(CallerVerifier.GetString2(-1142996476))
-                    TxtSqlPassword.Text = reader.Item(CallerVerifier.GetString2(-1143020957))
+                    ValueTextEdit1.Text = reader.Item(CallerVerifier.GetString2(-1142996425))
+                    ValueTextEdit2.Text = reader.Item(CallerVerifier.GetString2(-1142996476))
+                    InfoTextEdit.Text = reader.Item(CallerVerifier.GetString2(-1143020957))
                     ' Lookup IDs of 0 or less are skipped, so those lookups keep their previous
                     ' value.
                     If reader.Item(CallerVerifier.GetString2(-1142996457)) > 0 Then ParentLookUpEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1142996457))
                     If reader.Item(CallerVerifier.GetString2(-1142995988)) > 0 Then StatusLookUpEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1142995988))
-                    If reader.Item(CallerVerifier.GetString2(-1142995972)) > 0 Then CmbDatabaseLayer.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142995972)))
-                    If reader.Item(CallerVerifier.GetString2(-1144293780)) > 0 Then LookUpEdit1.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1144293780)))
-                    If reader.Item(CallerVerifier.GetString2(-1142996018)) > 0 Then CrmFirmId.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996018)))
+                    If reader.Item(CallerVerifier.GetString2(-1142995972)) > 0 Then ScheduleLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142995972)))
+                    If reader.Item(CallerVerifier.GetString2(-1144293780)) > 0 Then CategoryLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1144293780)))
+                    If reader.Item(CallerVerifier.GetString2(-1142996018)) > 0 Then OvertimeLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996018)))
                     ' Shift and Employee are explicitly cleared for a non-positive ID, unlike the
                     ' lookups above.
                     If reader.Item(CallerVerifier.GetString2(-1142996002)) > 0 Then ShiftLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996002))) Else ShiftLookUpEdit.EditValue = DBNull.Value
-                    If reader.Item(CallerVerifier.GetString2(-1142996063)) > 0 Then CmbApplicationLayer.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996063))) Else CmbApplicationLayer.EditValue = DBNull.Value
+                    If reader.Item(CallerVerifier.GetString2(-1142996063)) > 0 Then EmployeeLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996063))) Else EmployeeLookUpEdit.EditValue = DBNull.Value
                     ActiveCheckEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1144489327))
                 End If
                 reader.Close()
@@ -293,21 +293,21 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 If reader.HasRows Then
                     reader.Read()
                     CodeEdit.Text = reader.Item(CallerVerifier.GetString2(-1144124964))
-                    LictypeCb.Text = reader.Item(CallerVerifier.GetString2(-1144102463))
-                    Text = CallerVerifier.GetString2(-1142996405) & LictypeCb.Text
+                    NameEdit.Text = reader.Item(CallerVerifier.GetString2(-1144102463))
+                    Text = CallerVerifier.GetString2(-1142996405) & NameEdit.Text
                     NoteMemoEdit.Text = reader.Item(CallerVerifier.GetString2(-1144489263))
                     DescriptionMemoEdit.Text = reader.Item(CallerVerifier.GetString2(-1142996400))
                     RemarksMemoEdit.Text = reader.Item(CallerVerifier.GetString2(-1142996441))
-                    TxtCrmNotification.Text = reader.Item(CallerVerifier.GetString2(-1142996425))
-                    KolonAdı2.Text = reader.Item(CallerVerifier.GetString2(-1142996476))
-                    TxtSqlPassword.Text = reader.Item(CallerVerifier.GetString2(-1143020957))
+                    ValueTextEdit1.Text = reader.Item(CallerVerifier.GetString2(-1142996425))
+                    ValueTextEdit2.Text = reader.Item(CallerVerifier.GetString2(-1142996476))
+                    InfoTextEdit.Text = reader.Item(CallerVerifier.GetString2(-1143020957))
                     If reader.Item(CallerVerifier.GetString2(-1142996457)) > 0 Then ParentLookUpEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1142996457))
                     If reader.Item(CallerVerifier.GetString2(-1142995988)) > 0 Then StatusLookUpEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1142995988))
-                    If reader.Item(CallerVerifier.GetString2(-1142995972)) > 0 Then CmbDatabaseLayer.EditValue = reader.Item(CallerVerifier.GetString2(-1142995972))
-                    If reader.Item(CallerVerifier.GetString2(-1144293780)) > 0 Then LookUpEdit1.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1144293780)))
-                    If reader.Item(CallerVerifier.GetString2(-1142996018)) > 0 Then CrmFirmId.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996018)))
+                    If reader.Item(CallerVerifier.GetString2(-1142995972)) > 0 Then ScheduleLookUpEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1142995972))
+                    If reader.Item(CallerVerifier.GetString2(-1144293780)) > 0 Then CategoryLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1144293780)))
+                    If reader.Item(CallerVerifier.GetString2(-1142996018)) > 0 Then OvertimeLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996018)))
                     If reader.Item(CallerVerifier.GetString2(-1142996002)) > 0 Then ShiftLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996002))) Else ShiftLookUpEdit.EditValue = DBNull.Value
-                    If reader.Item(CallerVerifier.GetString2(-1142996063)) > 0 Then CmbApplicationLayer.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996063))) Else CmbApplicationLayer.EditValue = DBNull.Value
+                    If reader.Item(CallerVerifier.GetString2(-1142996063)) > 0 Then EmployeeLookUpEdit.EditValue = Convert.ToInt32(reader.Item(CallerVerifier.GetString2(-1142996063))) Else EmployeeLookUpEdit.EditValue = DBNull.Value
                     ActiveCheckEdit.EditValue = reader.Item(CallerVerifier.GetString2(-1144489327))
                 End If
                 reader.Close()

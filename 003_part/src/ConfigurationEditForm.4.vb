@@ -316,8 +316,8 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
         ' IIf evaluates both arguments. A DBNull category is replaced by 0 before conversion to
         ' String.
-        DataAccess2.OpenLookUpChildForm(Me, Translate(CallerVerifier.GetString2(-1142995219)), CallerVerifier.GetString2(-1144910256), "", Translate(CallerVerifier.GetString2(-1144118279)), LookUpEdit1, 350, 600,
-                CType(IIf(IsDBNull(LookUpEdit1.EditValue), 0, CategoryLookUpEdit.EditValue), String), Nothing, 33)
+        DataAccess2.OpenLookUpChildForm(Me, Translate(CallerVerifier.GetString2(-1142995219)), CallerVerifier.GetString2(-1144910256), "", Translate(CallerVerifier.GetString2(-1144118279)), CategoryLookUpEdit, 350, 600,
+                CType(IIf(IsDBNull(CategoryLookUpEdit.EditValue), 0, CategoryLookUpEdit.EditValue), String), Nothing, 33)
 
     End Sub
 
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
     Private Sub UpdateStatusIcon()
         Try
-            If AppHelper.IsValidTaxNumber(SvRemoteDBKey.Text) = True Then
+            If AppHelper.IsValidTaxNumber(TaxNumberTextEdit.Text) = True Then
                 TaxNumberStatusIcon.Image = ImageResources.GetBitmap1133
                 TaxNumberStatusIcon.ToolTip = String.Empty
             Else
@@ -351,15 +351,15 @@ Partial Public NotInheritable Class ConfigurationEditForm
     Private Sub CheckDuplicateCode()
         Try
             ' Only a non-empty tax number that passed IsValidTaxNumber is looked up.
-            If TaxNumberStatusIcon.ToolTip = String.Empty And SvRemoteDBKey.Text.Length > 0 Then
+            If TaxNumberStatusIcon.ToolTip = String.Empty And TaxNumberTextEdit.Text.Length > 0 Then
                 Dim duplicateCount As Integer
                 ' Single quotes are doubled because the tax number is concatenated into the query
                 ' text.
-                duplicateCount = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & SvRemoteDBKey.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247))
+                duplicateCount = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & TaxNumberTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247))
                 ' When editing, exactly one match on this record id means the tax number already
                 ' belongs to this record, and no prompt is shown whatever duplicateCount is.
                 If _isNewRecord = False Then
-                    Dim ownCount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & SvRemoteDBKey.Text.Replace("'", "''") & CallerVerifier.GetString2(-1142995298) & _recordId.ToString & "")
+                    Dim ownCount As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142995288) & TaxNumberTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1142995298) & _recordId.ToString & "")
                     If ownCount = 1 Then
                         Exit Sub
                     End If
@@ -367,9 +367,9 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 If duplicateCount > 0 Then
                     ' No is the default button. Only Yes opens the report for the codes of the
                     ' matching records.
-                    If XtraMessageBox.Show(String.Format(Translate(CallerVerifier.GetString2(-1142995358)), duplicateCount, SvRemoteDBKey.Text), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+                    If XtraMessageBox.Show(String.Format(Translate(CallerVerifier.GetString2(-1142995358)), duplicateCount, TaxNumberTextEdit.Text), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                         Dim codes As String
-                        codes = DataAccess2.ConcatenateColumn(CallerVerifier.GetString2(-1142995007) & SvRemoteDBKey.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247), CallerVerifier.GetString2(-1144066343), False)
+                        codes = DataAccess2.ConcatenateColumn(CallerVerifier.GetString2(-1142995007) & TaxNumberTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144101247), CallerVerifier.GetString2(-1144066343), False)
                         FormLauncher.OpenReportViewer(Me, "", CallerVerifier.GetString2(-1142995010), CallerVerifier.GetString2(-1142995053) & codes & CallerVerifier.GetString2(-1144051193))
                     End If
                 End If
@@ -387,7 +387,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
     ''' </summary>
     Private Function ValidateInputs() As Boolean
         Try
-            If SirketKodu.Text.Length = 0 Then
+            If NameTextEdit.Text.Length = 0 Then
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1142995078)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Return False
@@ -397,11 +397,11 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1144843850)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If SvRemoteDBKey.Text.Length > 0 And GridHelper.ValidateLookUpEdit(TaxOfficeLookUpEdit, String.Empty, False, False) = False Then
+            If TaxNumberTextEdit.Text.Length > 0 And GridHelper.ValidateLookUpEdit(TaxOfficeLookUpEdit, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1142995187)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) = False Then
+            If GridHelper.ValidateLookUpEdit(CategoryLookUpEdit, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(Translate(CallerVerifier.GetString2(-1142994778)), Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If

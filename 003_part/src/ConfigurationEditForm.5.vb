@@ -54,13 +54,13 @@ Partial Public NotInheritable Class ConfigurationEditForm
                     Dim columns As String
                     Dim values As String
                     columns = CallerVerifier.GetString2(-1142994011)
-                    values = CallerVerifier.GetString2(-1142994052) & AppHelper.EscapeQuotes(SirketKodu.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
-                    AppHelper.AppendFieldToLists(TxtDbPass.Text, CallerVerifier.GetString2(-1142996948), columns, values, True, False, False)
-                    AppHelper.AppendFieldToLists(TxtCrmId.Text, CallerVerifier.GetString2(-1142996988), columns, values, True, False, False)
-                    AppHelper.AppendFieldToLists(TxtDbSize.Text, CallerVerifier.GetString2(-1142996483), columns, values, True, False, False)
-                    AppHelper.AppendFieldToLists(TxtCrmCompanyId.Text, CallerVerifier.GetString2(-1142996599), columns, values, True, True, False)
-                    AppHelper.AppendFieldToLists(TxtFirma.Text, CallerVerifier.GetString2(-1142996567), columns, values, True, False, False)
-                    AppHelper.AppendFieldToLists(TxtSqlServer.Text, CallerVerifier.GetString2(-1142996912), columns, values, True, False, False)
+                    values = CallerVerifier.GetString2(-1142994052) & AppHelper.EscapeQuotes(NameTextEdit.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    AppHelper.AppendFieldToLists(Detail1TextEdit.Text, CallerVerifier.GetString2(-1142996948), columns, values, True, False, False)
+                    AppHelper.AppendFieldToLists(Detail2TextEdit.Text, CallerVerifier.GetString2(-1142996988), columns, values, True, False, False)
+                    AppHelper.AppendFieldToLists(DescriptionTextEdit.Text, CallerVerifier.GetString2(-1142996483), columns, values, True, False, False)
+                    AppHelper.AppendFieldToLists(PrintDescriptionTextEdit.Text, CallerVerifier.GetString2(-1142996599), columns, values, True, True, False)
+                    AppHelper.AppendFieldToLists(Detail3TextEdit.Text, CallerVerifier.GetString2(-1142996567), columns, values, True, False, False)
+                    AppHelper.AppendFieldToLists(Detail4TextEdit.Text, CallerVerifier.GetString2(-1142996912), columns, values, True, False, False)
                     AppHelper.AppendFieldToLists(Detail5TextEdit.Text, CallerVerifier.GetString2(-1142994111), columns, values, True, False, False)
                     AppHelper.AppendFieldIfNotEmpty(FirstLookUpEdit.EditValue, CallerVerifier.GetString2(-1142996615), columns, values)
                     AppHelper.AppendFieldIfNotEmpty(SecondLookUpEdit.EditValue, CallerVerifier.GetString2(-1142996667), columns, values)
@@ -105,13 +105,13 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         End Try
                     End If
                 Else
-                    sql = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993784) & AppHelper.EscapeQuotes(SirketKodu.Text) & CallerVerifier.GetString2(-1142993770) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993798) & AppHelper.EscapeQuotes(TxtDbPass.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993844) & AppHelper.EscapeQuotes(TxtCrmId.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993833) & AppHelper.EscapeQuotes(TxtDbSize.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993857) & AppHelper.EscapeQuotes(TxtFirma.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993907) & AppHelper.EscapeQuotes(TxtCrmCompanyId.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993429) & AppHelper.EscapeQuotes(TxtSqlServer.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993784) & AppHelper.EscapeQuotes(NameTextEdit.Text) & CallerVerifier.GetString2(-1142993770) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993798) & AppHelper.EscapeQuotes(Detail1TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993844) & AppHelper.EscapeQuotes(Detail2TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993833) & AppHelper.EscapeQuotes(DescriptionTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993857) & AppHelper.EscapeQuotes(Detail3TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993907) & AppHelper.EscapeQuotes(PrintDescriptionTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993429) & AppHelper.EscapeQuotes(Detail4TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
                     If GridHelper.ValidateLookUpEdit(FirstLookUpEdit, String.Empty, False, False) Then sql += CallerVerifier.GetString2(-1142993413) & FirstLookUpEdit.EditValue
                     If GridHelper.ValidateLookUpEdit(SecondLookUpEdit, String.Empty, False, False) Then sql += CallerVerifier.GetString2(-1142993419) & SecondLookUpEdit.EditValue
                     If GridHelper.ValidateLookUpEdit(ThirdLookUpEdit, String.Empty, False, False) Then sql += CallerVerifier.GetString2(-1142993446) & ThirdLookUpEdit.EditValue
@@ -157,13 +157,13 @@ Partial Public NotInheritable Class ConfigurationEditForm
                     Dim columns As String
                     Dim values As String
                     columns = CallerVerifier.GetString2(-1142994011)
-                    values = AppHelper.QuoteValue(Format(Now.Date, CallerVerifier.GetString2(-1144116678))) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SirketKodu.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
-                    AppHelper.AppendFieldToLists(TxtDbPass.Text, CallerVerifier.GetString2(-1142996948), columns, values, False, False, False)
-                    AppHelper.AppendFieldToLists(TxtCrmId.Text, CallerVerifier.GetString2(-1142996988), columns, values, False, False, False)
-                    AppHelper.AppendFieldToLists(TxtDbSize.Text, CallerVerifier.GetString2(-1142996483), columns, values, False, False, False)
-                    AppHelper.AppendFieldToLists(TxtCrmCompanyId.Text, CallerVerifier.GetString2(-1142996599), columns, values, False, True, False)
-                    AppHelper.AppendFieldToLists(TxtFirma.Text, CallerVerifier.GetString2(-1142996567), columns, values, False, False, False)
-                    AppHelper.AppendFieldToLists(TxtSqlServer.Text, CallerVerifier.GetString2(-1142996912), columns, values, False, False, False)
+                    values = AppHelper.QuoteValue(Format(Now.Date, CallerVerifier.GetString2(-1144116678))) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(NameTextEdit.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    AppHelper.AppendFieldToLists(Detail1TextEdit.Text, CallerVerifier.GetString2(-1142996948), columns, values, False, False, False)
+                    AppHelper.AppendFieldToLists(Detail2TextEdit.Text, CallerVerifier.GetString2(-1142996988), columns, values, False, False, False)
+                    AppHelper.AppendFieldToLists(DescriptionTextEdit.Text, CallerVerifier.GetString2(-1142996483), columns, values, False, False, False)
+                    AppHelper.AppendFieldToLists(PrintDescriptionTextEdit.Text, CallerVerifier.GetString2(-1142996599), columns, values, False, True, False)
+                    AppHelper.AppendFieldToLists(Detail3TextEdit.Text, CallerVerifier.GetString2(-1142996567), columns, values, False, False, False)
+                    AppHelper.AppendFieldToLists(Detail4TextEdit.Text, CallerVerifier.GetString2(-1142996912), columns, values, False, False, False)
                     AppHelper.AppendFieldToLists(Detail5TextEdit.Text, CallerVerifier.GetString2(-1142994111), columns, values, True, False, False)
                     AppHelper.AppendFieldIfNotEmpty(FirstLookUpEdit.EditValue, CallerVerifier.GetString2(-1142996615), columns, values)
                     AppHelper.AppendFieldIfNotEmpty(SecondLookUpEdit.EditValue, CallerVerifier.GetString2(-1142996667), columns, values)
@@ -210,13 +210,13 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         End Try
                     End If
                 Else
-                    sql = CallerVerifier.GetString2(-1142993172) & AppHelper.EscapeQuotes(SirketKodu.Text) & CallerVerifier.GetString2(-1142993770) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993185) & AppHelper.EscapeQuotes(TxtDbPass.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993246) & AppHelper.EscapeQuotes(TxtCrmId.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993226) & AppHelper.EscapeQuotes(TxtDbSize.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993249) & AppHelper.EscapeQuotes(TxtFirma.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993298) & AppHelper.EscapeQuotes(TxtCrmCompanyId.Text) & CallerVerifier.GetString2(-1144101247)
-                    sql &= CallerVerifier.GetString2(-1142993291) & AppHelper.EscapeQuotes(TxtSqlServer.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql = CallerVerifier.GetString2(-1142993172) & AppHelper.EscapeQuotes(NameTextEdit.Text) & CallerVerifier.GetString2(-1142993770) & AppHelper.EscapeQuotes(CodeTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993185) & AppHelper.EscapeQuotes(Detail1TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993246) & AppHelper.EscapeQuotes(Detail2TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993226) & AppHelper.EscapeQuotes(DescriptionTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993249) & AppHelper.EscapeQuotes(Detail3TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993298) & AppHelper.EscapeQuotes(PrintDescriptionTextEdit.Text) & CallerVerifier.GetString2(-1144101247)
+                    sql &= CallerVerifier.GetString2(-1142993291) & AppHelper.EscapeQuotes(Detail4TextEdit.Text) & CallerVerifier.GetString2(-1144101247)
                     If GridHelper.ValidateLookUpEdit(FirstLookUpEdit, String.Empty, False, False) Then sql += CallerVerifier.GetString2(-1142993413) & FirstLookUpEdit.EditValue
                     If GridHelper.ValidateLookUpEdit(SecondLookUpEdit, String.Empty, False, False) Then sql += CallerVerifier.GetString2(-1142993419) & SecondLookUpEdit.EditValue
                     If GridHelper.ValidateLookUpEdit(ThirdLookUpEdit, String.Empty, False, False) Then sql += CallerVerifier.GetString2(-1142993446) & ThirdLookUpEdit.EditValue
@@ -278,7 +278,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
         Try
             GridHelper.ShowWarningNotice(String.Empty)
             ProcessingState.PrimaryLayout.SelectedId = newRecordId
-            ProcessingState.PrimaryLayout.SelectedName = SirketKodu.Text
+            ProcessingState.PrimaryLayout.SelectedName = NameTextEdit.Text
             ServiceRegistry.GetSlot95.RefreshData()
             ServiceRegistry.GetSlot95.RefreshLookUps()
             Me.Close()
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
     End Sub
 
     Private Sub SyncEditText(ByVal sender As Object, ByVal e As EventArgs)
-        TxtCrmCompanyId.Text = TxtDbSize.Text
+        PrintDescriptionTextEdit.Text = DescriptionTextEdit.Text
     End Sub
 #End Region
 

@@ -42,7 +42,7 @@ Partial Public NotInheritable Class ConfigurationForm2
 
             DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143408165), AppHelper.GetLookUpValueOrNull(BE_FiscaleCodicePaese, False), RegistryValueKind.String)
 
-            DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143417278), FirstCheck.Checked, RegistryValueKind.DWord)
+            DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143417278), CHK_matcliINDIRIZZO_FATTURAZIONE.Checked, RegistryValueKind.DWord)
 
             DataAccess.RegistryStore.SetValue(CallerVerifier.GetString2(-1143971472), GetEnableCheck.Checked, RegistryValueKind.DWord)
 
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class ConfigurationForm2
             GridHelper.RestoreLookUpValue(GetModeLookUp, CallerVerifier.GetString2(-1143408135))
             GridHelper.RestoreLookUpValue(BE_FiscaleCodicePaese, CallerVerifier.GetString2(-1143408165))
 
-            FirstCheck.Checked = DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143417278), False)
+            CHK_matcliINDIRIZZO_FATTURAZIONE.Checked = DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143417278), False)
 
             GetEnableCheck.Checked = DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143971472), False)
 

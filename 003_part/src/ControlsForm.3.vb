@@ -31,13 +31,13 @@ Partial Public NotInheritable Class ControlsForm
             ' The Tag holds the WHERE fragment for the branch query. "NOT 1=0" is always true, so
             ' the branch filter can be appended with AND or left off. The ';'-separated setting
             ' becomes a comma list, so "A;B" gives "u.Branch IN (A,B)".
-            TextEdit37.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
-            GridHelper.BindCheckedComboBoxToQuery(TextEdit37, TextEdit37.Tag, "KodeBranch", "NamaBranch")
+            BranchCheckedComboBoxEdit.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            GridHelper.BindCheckedComboBoxToQuery(BranchCheckedComboBoxEdit, BranchCheckedComboBoxEdit.Tag, "KodeBranch", "NamaBranch")
             ' DataAccess.ControlTypeName is a shared query holder. Each block overwrites it just
             ' before passing it on, so the blocks below must not depend on an earlier value.
             DataAccess.ControlTypeName = "SELECT DISTINCT a.ID, a.Description, a.Branch FROM Users AS a WHERE NOT a.ID='1602660883' AND NOT a.Branch ='' AND " + DataAccess.ExportFolderName + " ORDER BY a.Description ASC"
-            TextEdit37.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
-            TextEdit37.RefreshEditValue()
+            BranchCheckedComboBoxEdit.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
+            BranchCheckedComboBoxEdit.RefreshEditValue()
             CheckedComboBoxEdit18.Tag = "NOT 1=0"
             GridHelper.BindCheckedComboBoxToQuery(CheckedComboBoxEdit18, CheckedComboBoxEdit18.Tag, "ID", "Description")
             CheckedComboBoxEdit18.CheckAll()
@@ -53,11 +53,11 @@ Partial Public NotInheritable Class ControlsForm
             If DataAccess.SettingsKey.GetValue("user_role_active", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
                 branchList2 = DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Replace(";"c, ","c)
             End If
-            TextEdit46.Tag = "NOT 1=0" & IIf(branchList2.Length > 0, " AND u.Branch IN " & "(" & branchList2 & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
-            GridHelper.BindCheckedComboBoxToQuery(TextEdit46, TextEdit46.Tag, "KodeBranch", "NamaBranch")
+            BranchCheckedComboBoxEdit2.Tag = "NOT 1=0" & IIf(branchList2.Length > 0, " AND u.Branch IN " & "(" & branchList2 & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            GridHelper.BindCheckedComboBoxToQuery(BranchCheckedComboBoxEdit2, BranchCheckedComboBoxEdit2.Tag, "KodeBranch", "NamaBranch")
             DataAccess.ControlTypeName = "SELECT DISTINCT a.ID, a.Description, a.Branch FROM Users AS a WHERE NOT a.ID='1602660883' AND NOT a.Branch ='' AND " + DataAccess.ExportFolderName + " ORDER BY a.Description ASC"
-            TextEdit46.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
-            TextEdit46.RefreshEditValue()
+            BranchCheckedComboBoxEdit2.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
+            BranchCheckedComboBoxEdit2.RefreshEditValue()
             Dim branchList3 As String = String.Empty
             If DataAccess.SettingsKey.GetValue("user_role_active", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
                 branchList3 = DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Replace(";"c, ","c)
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class ControlsForm
             TextEdit10.Text = "<color='blue'>Peripheral report with branch [" & _reportKey & "] date from " & dateFrom & " until " & dateTo & "</color>"
             TextEdit24.Text = "<color='blue'>Peripheral report with branch [" & _reportKey & "] date from " & dateFrom & " until " & dateTo & " Grouped by year</color>"
             TextEdit40.Text = "<color='blue'>Peripheral report with branch [" & _reportKey & "] date from " & dateFrom & " until " & dateTo & " Grouped by year</color>"
-            TextEdit48.Text = "<color='blue'>Peripheral report with branch [" & _reportKey & "] date from " & dateFrom & " until " & dateTo & " Grouped by branch</color>"
+            BranchTitleTextEdit.Text = "<color='blue'>Peripheral report with branch [" & _reportKey & "] date from " & dateFrom & " until " & dateTo & " Grouped by branch</color>"
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Label Title : " & ex.Message.ToString(), 10000)
         End Try

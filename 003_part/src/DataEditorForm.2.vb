@@ -14,8 +14,8 @@ Partial Public NotInheritable Class DataEditorForm
                 MyBase.Close()
             End If
             ' The second reference field is revealed only when it already holds text.
-            If Me.LabelControl46.Text.Length > 0 Then
-                Me.LabelControl46.Visible = True
+            If Me.ReferenceTwoTextEdit.Text.Length > 0 Then
+                Me.ReferenceTwoTextEdit.Visible = True
                 Me.ReferenceTwoLabel.Visible = True
             End If
             Dim sqlReader As SqlClient.SqlDataReader
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class DataEditorForm
     End Sub
 
     Private Sub OpenFirstHelp(sender As Object, e As EventArgs)
-        FormLauncher.ShowMemoEditor(Me.termDesc)
+        FormLauncher.ShowMemoEditor(Me.ResponseMemoEdit)
     End Sub
 
     Private Sub ShowAbout(sender As Object, e As EventArgs)
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class DataEditorForm
         Me.SubmitTypeTwoButton.Enabled = False
         Dim result As Boolean = False
         Try
-            result = Await PaymentGateway2.SubmitFormAsync(2, _serviceId, _stage, LabelControl46.Text, ViewMode, ItemId, _receiptInfo, Me, LabelControl8, variableBankIncluded, RequestMemoEdit, termDesc, taxInvoiceRemark)
+            result = Await PaymentGateway2.SubmitFormAsync(2, _serviceId, _stage, ReferenceTwoTextEdit.Text, ViewMode, ItemId, _receiptInfo, Me, StatusLabel, StatusPictureEdit, RequestMemoEdit, ResponseMemoEdit, DetailMemoEdit)
         Catch ex As Exception
             ' The splash is closed here only when the submit throws.
             SplashScreenManager.CloseForm(False)
@@ -198,7 +198,7 @@ Partial Public NotInheritable Class DataEditorForm
         Me.SubmitTypeOneButton.Enabled = False
         Dim result As Boolean = False
         Try
-            result = Await PaymentGateway2.SubmitFormAsync(1, _serviceId, _stage, TelephoneNumbertextEdit3.Text, ViewMode, ItemId, _receiptInfo, Me, LabelControl8, variableBankIncluded, RequestMemoEdit, termDesc, taxInvoiceRemark)
+            result = Await PaymentGateway2.SubmitFormAsync(1, _serviceId, _stage, ReferenceOneTextEdit.Text, ViewMode, ItemId, _receiptInfo, Me, StatusLabel, StatusPictureEdit, RequestMemoEdit, ResponseMemoEdit, DetailMemoEdit)
         Catch ex As Exception
             SplashScreenManager.CloseForm(False)
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144952994) & ex.Message.ToString, 10000)
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class DataEditorForm
             ' The settings are stored in the field that the submit handlers also pass on, so
             ' loading the table also refreshes the settings later submits use.
             _receiptInfo = JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(settingsJson, PaymentGateway2.JsonSettings)
-            Dim table As DataTable = Await PaymentGateway2.ExportTableByIdAsync(PaymentGateway2.GetProjectKey(ProjectId), _receiptInfo, termDesc, taxInvoiceRemark)
+            Dim table As DataTable = Await PaymentGateway2.ExportTableByIdAsync(PaymentGateway2.GetProjectKey(ProjectId), _receiptInfo, ResponseMemoEdit, DetailMemoEdit)
             ' Only one grid window is kept. If one is already open, it is activated and the table
             ' fetched above is not shown in it.
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144009653)) = False Then
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class DataEditorForm
     Private Sub ExportSelection(sender As Object, e As EventArgs)
         Try
             ' With both memos empty, nothing is written or mailed.
-            If Me.RequestMemoEdit.Text.Length = 0 And Me.termDesc.Text.Length = 0 Then
+            If Me.RequestMemoEdit.Text.Length = 0 And Me.ResponseMemoEdit.Text.Length = 0 Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144142113), 10000)
                 Return
             End If
@@ -259,10 +259,10 @@ Partial Public NotInheritable Class DataEditorForm
                     End If
                 End If
             End If
-            If Me.termDesc.Text.Length > 0 Then
+            If Me.ResponseMemoEdit.Text.Length > 0 Then
                 filePath = AppHelper.CombinePathSegments(folder, CallerVerifier.GetString2(-1142071407) & serial & CallerVerifier.GetString2(-1144120764))
                 If filePath.Length > 0 Then
-                    AppHelper.WriteTextFileWithEncodingName(filePath, Me.termDesc.Text, CallerVerifier.GetString2(-1144098366))
+                    AppHelper.WriteTextFileWithEncodingName(filePath, Me.ResponseMemoEdit.Text, CallerVerifier.GetString2(-1144098366))
                     If attachments.Length > 0 Then
                         attachments = attachments & CallerVerifier.GetString2(-1144028248) & filePath
                     Else
@@ -284,7 +284,7 @@ Partial Public NotInheritable Class DataEditorForm
     End Sub
 
     Private Sub PreviewText(sender As Object, e As EventArgs)
-        FormLauncher.ShowTextWindow(Me.taxInvoiceRemark.Text, False, 890, 700, String.Empty)
+        FormLauncher.ShowTextWindow(Me.DetailMemoEdit.Text, False, 890, 700, String.Empty)
     End Sub
 
     Private Sub CopyFirstText(sender As Object, e As EventArgs)
@@ -293,7 +293,7 @@ Partial Public NotInheritable Class DataEditorForm
     End Sub
 
     Private Sub CopySecondText(sender As Object, e As EventArgs)
-        My.Computer.Clipboard.SetText(Me.termDesc.Text)
+        My.Computer.Clipboard.SetText(Me.ResponseMemoEdit.Text)
         GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142087581), 5000)
     End Sub
 
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class DataEditorForm
     End Sub
 
     Private Sub OpenPreview(sender As Object, e As EventArgs)
-        FormLauncher.ShowMemoEditor(Me.taxInvoiceRemark)
+        FormLauncher.ShowMemoEditor(Me.DetailMemoEdit)
     End Sub
 
     Private Sub OpenSecondDetailWindow(sender As Object, e As EventArgs)

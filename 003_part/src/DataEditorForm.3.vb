@@ -32,14 +32,14 @@ Partial Class DataEditorForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim processSucceeded As Boolean = False
-            If stockItemCycleCount.Checked Then
+            If chkRunImport.Checked Then
                 processSucceeded = Await DataImporter.RunFormWithOptionsAsync(Me, False, ParentId, False, False, Nothing, Nothing, True, Nothing, 2, Nothing, False, False, 0)
                 If processSucceeded Then txtStatus.Text = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144102554), CallerVerifier.GetString2(-1144100244)) &
                                                      CallerVerifier.GetString2(-1144346273) & ParentId)
                 Refresh()
             End If
             ' Printing needs a successful import, so with import unchecked nothing is printed.
-            If processSucceeded And stockItemMandatorySerial.Checked Then
+            If processSucceeded And chkPrint.Checked Then
                 ReportContext.PrintJobRunner.ylx(Me, ParentId, False, False, True, 0D, 0D, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
                 picStatus.Image = ImageResources.GetBitmap1113()
                 Refresh()
@@ -78,7 +78,7 @@ Partial Class DataEditorForm
             Dim limit As Integer = CInt(txtLimit.EditValue)
             succeeded = Await PaymentGateway2.ProcessPaymentAsync(ParentId, _serviceId, _stage, True, CInt(IIf(_isReadOnly, 0, 1)), firstPercent, secondPercent, limit, True, ViewMode, ItemId, txtReference.Text, Me,
                                  MemoToLogInMarketingSendMail, MemoSubjectInMarketingSendMail, memoDetails, OwnboxInMarketingSendMail,
-                                 PasswordInMarketingSendMail, _pendingNote, CInt(IIf(chkDelay.Checked, 60, 0)), stockItemReturn.Checked)
+                                 PasswordInMarketingSendMail, _pendingNote, CInt(IIf(chkDelay.Checked, 60, 0)), chkOption.Checked)
 
             ' RunRefreshAsync is an Async Sub and is not awaited, so this call returns at its
             ' first Await and the Finally block below runs before the import and print finish.

@@ -30,7 +30,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                     For Each drs As DataRow In LeftItemTable.Rows
                         ImportProgress.PerformStep()
                         ImportProgress.Update()
-                        PathLabel.Text = String.Format(TranslationModule.Translate("{0}/{1}"), ImportProgress.EditValue, ImportProgress.Properties.Maximum)
+                        LabelControl2.Text = String.Format(TranslationModule.Translate("{0}/{1}"), ImportProgress.EditValue, ImportProgress.Properties.Maximum)
 
                         'ถ้าไม่มีคำนำหน้าชื่อ
                         If AppHelper.IsNullOrEmptyValue(drs.Item("PrefixNa")) Then
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class ReportFilterForm4
                         ImportProgress.PerformStep()
                         ImportProgress.Update()
                         Application.DoEvents()
-                        PathLabel.Text = String.Format(TranslationModule.Translate("{0}/{1}"), ImportProgress.EditValue, ImportProgress.Properties.Maximum)
+                        LabelControl2.Text = String.Format(TranslationModule.Translate("{0}/{1}"), ImportProgress.EditValue, ImportProgress.Properties.Maximum)
 
                         'ถ้าไม่มีคำนำหน้าชื่อ
                         If AppHelper.IsNullOrEmptyValue(drs.Item("PrefixNa")) Then
