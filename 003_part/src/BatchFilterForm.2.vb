@@ -267,7 +267,7 @@ Partial Public NotInheritable Class BatchFilterForm
         End Try
     End Sub
 
-    Private Sub OnOpenPreviewGridClicked(sender As Object, e As EventArgs)
+    Private Sub OnOpenPreviewGridClicked(sender As Object, e As EventArgs) Handles ActionButton17.Click
         Try
 
             ' The Finally block re-enables this button on every path, including the Exit Sub for
