@@ -224,7 +224,7 @@ Partial Public NotInheritable Class BatchImportForm2
         FormLauncher.OpenReportViewer(Me, "", CallerVerifier.GetString2(-1142995010), "")
     End Sub
 
-    Private Sub OnEnableToggled(sender As Object, e As EventArgs)
+    Private Sub OnEnableToggled(sender As Object, e As EventArgs) Handles MainCheckBox.CheckedChanged
         ThirdGroup.Enabled = MainCheckBox.Checked
     End Sub
 
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class BatchImportForm2
         End Try
     End Sub
 
-    Private Sub OnDisableToggled(sender As Object, e As EventArgs)
+    Private Sub OnDisableToggled(sender As Object, e As EventArgs) Handles SecondCheckBox.CheckedChanged
         FifthTextBox.Enabled = Not SecondCheckBox.Checked
     End Sub
 

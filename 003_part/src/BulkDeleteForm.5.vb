@@ -136,7 +136,7 @@ Partial Public NotInheritable Class BulkDeleteForm
         End Try
     End Sub
 
-    Private Sub UpdateItemInfoEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateItemInfoEnabled(sender As Object, e As EventArgs) Handles cbTxt.CheckedChanged
         DescriptionText.Enabled = Not cbTxt.Checked
     End Sub
 

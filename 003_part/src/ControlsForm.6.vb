@@ -28,12 +28,12 @@ Partial Public NotInheritable Class ControlsForm
         SecondAttachmentEdit.Text = AppHelper.BrowseForSaveFile("-", SecondAttachmentEdit.Text)
     End Sub
 
-    Private Sub SyncEnabledGroupOne(sender As Object, e As EventArgs)
+    Private Sub SyncEnabledGroupOne(sender As Object, e As EventArgs) Handles CheckEdit51.CheckedChanged
         GroupControl52.Enabled = CheckEdit51.Checked
         GroupControl8.Enabled = CheckEdit51.Checked
     End Sub
 
-    Private Sub SyncEnabledGroupTwo(sender As Object, e As EventArgs)
+    Private Sub SyncEnabledGroupTwo(sender As Object, e As EventArgs) Handles CheckEdit53.CheckedChanged
         GroupControl54.Enabled = CheckEdit53.Checked
         GroupControl35.Enabled = CheckEdit53.Checked
     End Sub
