@@ -797,7 +797,7 @@ Public NotInheritable Class CallerIdForm
                                                    MessageBoxIcon.Exclamation)
             ElseIf cnt.Name.Contains("cX+") Then
                 FormLauncher.OpenLookUpSearch(Me, Nothing, False, Nothing, 3)
-                ServiceRegistry.GetSlot04().SearchTextEdit.Text = CStr(cnt.Tag)
+                ServiceRegistry.GetSlot04().PhoneEdit1.Text = CStr(cnt.Tag)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen Nesneleri 'Express Bar Manager' üzerinde Taşıyın."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
@@ -834,7 +834,7 @@ Public NotInheritable Class CallerIdForm
                 Dim x As RecordEditForm10 = New RecordEditForm10(True, "ID", 0, Nothing, Nothing, String.Empty)
                 Me.AddOwnedForm(x)
                 x.Show()
-                ServiceRegistry.GetSlot49().KeyTextEdit.Text = CStr(cnt.Tag)
+                ServiceRegistry.GetSlot49().txtPhone.Text = CStr(cnt.Tag)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen Nesneleri 'Express Bar Manager' üzerinde Taşıyın."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If

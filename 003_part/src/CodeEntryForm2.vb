@@ -121,25 +121,25 @@ Public NotInheritable Class CodeEntryForm2
             Select Case _funcType
                 Case 1
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
-                        ServiceRegistry.GetSlot04().txPrefix.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetSlot04().NameTextEdit.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     Else
-                        ServiceRegistry.GetSlot04().txPrefix.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetSlot04().NameTextEdit.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     End If
                     bk = ServiceRegistry.GetSlot04().txStoreCode
-                    repository = ServiceRegistry.GetSlot04().RepositoryStoreCode
-                    view = ServiceRegistry.GetSlot04().View
+                    repository = ServiceRegistry.GetSlot04().CategoryLookUp
+                    view = ServiceRegistry.GetSlot04().MainGridView
                     If ItemEdit.Text = CallerVerifier.GetString2(-1144265486) Then
                         ServiceRegistry.GetSlot04().cbMust.Checked = False
                     End If
                 Case 2
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
-                        ServiceRegistry.GetSlot05().txStoreCode.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetSlot05()._codeTextEdit.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     Else
-                        ServiceRegistry.GetSlot05().txStoreCode.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetSlot05()._codeTextEdit.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     End If
                     bk = ServiceRegistry.GetSlot05().txStoreCode2
                     repository = ServiceRegistry.GetSlot05().rilookupStoreName
-                    view = ServiceRegistry.GetSlot05().View
+                    view = ServiceRegistry.GetSlot05()._mainGridView
                 Case 3
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
                         ServiceRegistry.GetSlot94().tePrefix.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)

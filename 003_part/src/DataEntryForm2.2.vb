@@ -30,6 +30,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Public LookupEdit1 As New RepositoryItemLookUpEdit
     Public LookupEdit2 As New RepositoryItemLookUpEdit
     Public LookupEdit3 As New RepositoryItemLookUpEdit
+    Public rilookupStoreName As New RepositoryItemLookUpEdit
     Private ChildTableName As String = CallerVerifier.GetString2(-1142040745)
     Private ChildKeyFieldName As String = CallerVerifier.GetString2(-1144101327)
     Private ChildValueBuffer As New List(Of String)
@@ -126,6 +127,8 @@ Partial Public NotInheritable Class DataEntryForm2
         Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
         Me.TextEdit5 = New DevExpress.XtraEditors.TextEdit()
         Me.PrimaryTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.txStoreCode2 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.BusinnesNameLookUpEdit = New DevExpress.XtraEditors.LookUpEdit()
         Me.LookUpEdit7 = New DevExpress.XtraEditors.LookUpEdit()
         Me.LookUpField6 = New DevExpress.XtraEditors.LookUpEdit()
         Me.LookUpField7 = New DevExpress.XtraEditors.LookUpEdit()
@@ -275,7 +278,7 @@ Partial Public NotInheritable Class DataEntryForm2
             Me.AccountTextEdit, Me.StatusLookUpEdit, Me.ResetValueEdit, Me.TextEdit8, Me.LastDateTextEdit, Me.EighthTextEdit,
             Me.TenthTextEdit, Me.GroupControl2, Me.DirectorLookUp, Me.CompanyLookUp, Me.CountryEdit, Me.RepositoryItemTextEdit1,
             Me.RepositoryItemLookUpEdit42, Me.RepositoryItemLookUpEdit53, Me.RepositoryItemLookUpEdit43, Me.RepositoryItemLookUpEdit51, Me.StatusCheckEdit, Me.SnippetTextEdit,
-            Me.FilePathTextEdit1, Me.FilePathTextEdit2, Me.FilePathTextEdit3, Me.PhoneTextBox1, Me.PhoneTextBox2, Me.PhoneTextBox3})
+            Me.FilePathTextEdit1, Me.FilePathTextEdit2, Me.FilePathTextEdit3, Me.PhoneTextBox1, Me.PhoneTextBox2, Me.PhoneTextBox3, Me.txStoreCode2, Me.BusinnesNameLookUpEdit})
         Me.Controls.Add(layout)
         Me._topDock.Dock = System.Windows.Forms.DockStyle.Top
         Me._barManager.DockControls.Add(Me._topDock)

@@ -273,6 +273,9 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents PrimaryTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LookUpEdit7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LookUpField6 As DevExpress.XtraEditors.LookUpEdit
+    ' The code and business-name lookups that CodeEntryForm2 sets on this form.
+    Friend WithEvents txStoreCode2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BusinnesNameLookUpEdit As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LookUpField7 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LookUpEdit4 As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents LookUpEdit5 As DevExpress.XtraEditors.LookUpEdit

@@ -15,7 +15,7 @@ Public Class DateRangeForm5
         Try
             ' Must run before the two date updates, because both queries run against the database
             ' named in this box.
-            ReferenceDateEdit.Text = ServiceRegistry.GetSlot52().CompanyEdit.Text
+            ReferenceDateEdit.Text = ServiceRegistry.GetSlot52().PathBox.Text
             UpdateEndDate()
             UpdateStartDate()
             FormLauncher.RestoreFormBounds(Me, 615, 200)

@@ -171,10 +171,10 @@ Partial Public NotInheritable Class EntryEditForm5
                 ' the category set from the scheduler above. A failure part way through keeps the
                 ' values already copied.
                 If _mode > 0 Then
-                    CustomerLookup.EditValue = ServiceRegistry.GetSlot77().CustomerEdit.EditValue
-                    StatusLookup.EditValue = ServiceRegistry.GetSlot77().StatusEdit.EditValue
-                    AssigneeLookup.EditValue = ServiceRegistry.GetSlot77().ContactEdit.EditValue
-                    CategoryLookup.EditValue = ServiceRegistry.GetSlot77().CategoryEdit.EditValue
+                    CustomerLookup.EditValue = ServiceRegistry.GetSlot77().ItemSearchLookUp.EditValue
+                    StatusLookup.EditValue = ServiceRegistry.GetSlot77().CategoryLookUp.EditValue
+                    AssigneeLookup.EditValue = ServiceRegistry.GetSlot77().SupplierSearchLookUp.EditValue
+                    CategoryLookup.EditValue = ServiceRegistry.GetSlot77().StatusLookUp.EditValue
                 End If
             Catch
             End Try

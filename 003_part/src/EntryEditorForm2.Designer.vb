@@ -239,6 +239,9 @@ Partial Class EntryEditorForm2
         Me.ComboBox4 = New DevExpress.XtraEditors.LookUpEdit()
         Me.ComboBox6 = New DevExpress.XtraEditors.LookUpEdit()
         Me.ComboBox7 = New DevExpress.XtraEditors.LookUpEdit()
+        Me.txStoreCode = New DevExpress.XtraEditors.LookUpEdit()
+        Me.cholFiredService = New DevExpress.XtraEditors.LookUpEdit()
+        Me.cbMust = New DevExpress.XtraEditors.CheckEdit()
         Me.MainBarManager.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.GetToolBar7})
         Me.MainBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.BarButton01, Me.BarButton05, Me.CommandButton20, Me.SubMenu1, Me.CommandButton8, Me.ViewMenu,
             Me.GetViewMenu, Me.GetStaticItem17, Me.GetStaticItem18, Me.GetBarButton15, Me.GetImportItem, Me.PassiveCountItem,
@@ -279,7 +282,7 @@ Partial Class EntryEditorForm2
             Me.GroupLookUp3, Me.TextBox12, Me.Button2, Me.TextBox2, Me.Label8, Me.TextBox32,
             Me.TextBox5, Me.TextBox6, Me.TextBox7, Me.TextBox8, Me.TextBox9, Me.Button3,
             Me.Button4, Me.TextEdit54, Me.TotalEdit, Me.LinkedLookUp, Me.NameTextEdit, Me.StatusLabel,
-            Me.ComboBox4, Me.ComboBox6, Me.ComboBox7})
+            Me.ComboBox4, Me.ComboBox6, Me.ComboBox7, Me.txStoreCode, Me.cholFiredService, Me.cbMust})
         Me.Controls.Add(layout)
         Me.ClientSize = New System.Drawing.Size(800, 600)
         Me.MainBarManager.Form = Me

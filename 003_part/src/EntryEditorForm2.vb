@@ -61,6 +61,10 @@ Partial Public NotInheritable Class EntryEditorForm2
     Friend WithEvents CheckEdit7 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Label78 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ComboBox7 As DevExpress.XtraEditors.LookUpEdit
+    ' The code and service lookups and the check that CodeEntryForm2 sets on this form; no piece declares them.
+    Friend WithEvents txStoreCode As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cholFiredService As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cbMust As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents Button52 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Button53 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ToolbarButton61 As DevExpress.XtraBars.BarButtonItem

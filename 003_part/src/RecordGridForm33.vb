@@ -336,7 +336,7 @@ Public NotInheritable Class RecordGridForm33
         If SaveRecord() Then
             isModified = False
             If ServiceRegistry.GetSlot17() IsNot Nothing Then
-                ServiceRegistry.GetSlot17().bcxs(Nothing, Nothing)
+                ServiceRegistry.GetSlot17().setPrintPreview_ItemClick(Nothing, Nothing)
                 If listView IsNot Nothing Then UpdateRecordCounter()
             End If
         End If

@@ -303,7 +303,7 @@ Public NotInheritable Class RecordGridForm56
         Try
             MainGridView.CloseEditor()
             If MainGridView.UpdateCurrentRow() Then SiparisVer(True)
-            ServiceRegistry.GetSlot77().barButtonSipariskontrolBilgi.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144000099)), MainGridView.DataRowCount)
+            ServiceRegistry.GetSlot77().PrintButtonItem.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144000099)), MainGridView.DataRowCount)
         Catch ex As Exception
 
         End Try
