@@ -140,7 +140,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 FormLauncher.OpenListWindow(Me, Nothing, Nothing, String.Empty, True)
                 ' The record id is written into the slot's editor only after OpenListWindow has
                 ' returned.
-                ServiceRegistry.GetSlot09.RecordIdEdit.EditValue = _recordId
+                ServiceRegistry.GetSlot09.SearchLookUp.EditValue = _recordId
             End If
         Catch ex As Exception
         End Try
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 FormLauncher.ShowWaitForm(Me)
                 ' The record id is written into the slot's editor only after ShowWaitForm has
                 ' returned.
-                ServiceRegistry.GetSlot11.RecordIdEdit.EditValue = _recordId
+                ServiceRegistry.GetSlot11.ProductLookup.EditValue = _recordId
             End If
         Catch ex As Exception
         End Try

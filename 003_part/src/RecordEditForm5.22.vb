@@ -157,8 +157,8 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub CopyEditorValues(sender As Object, e As ItemClickEventArgs)
         Try
             FormLauncher.ShowExportDialog(Me)
-            ServiceRegistry.GetSlot10().KindLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142081496))
-            ServiceRegistry.GetSlot10().ProductLookUp.EditValue = ProductSearchLookUp.EditValue
+            ServiceRegistry.GetSlot10().CategoryLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142081496))
+            ServiceRegistry.GetSlot10().ItemSearchLookUp.EditValue = ProductSearchLookUp.EditValue
         Catch
         End Try
     End Sub
