@@ -17,6 +17,10 @@ Public NotInheritable Class AllocationForm2
     Dim vinculacionComision As Boolean
 
     Dim controlSesion As String
+    ' The column names the concepts query returns and the two parts of the concept type lookup:
+    ' their module is not in the source, each holds its own name.
+    Const f_precio As String = "f_precio", f_precio1 As String = "f_precio1", emp2 As String = "emp2", f_art As String = "f_art"
+    Const f_nombre As String = "f_nombre", f_nombre_completo As String = "f_nombre_completo", f_porc As String = "f_porc", c_p As String = "c_p"
 
     Dim cronvinculociones As Integer
     Public CurrencySymbol As String = "*"
@@ -261,9 +265,9 @@ Public NotInheritable Class AllocationForm2
                 ' A value of 1 goes through GetSlot33 and any other value through GetSlot08.
                 ' BtnCancel_Click only gets here for 1 or 2.
                 If Me.cronvinculociones = 1 Then
-                    ServiceRegistry.GetSlot33().asov(consultas, -1, -1)
+                    ServiceRegistry.GetSlot33().AddRow(consultas, -1, -1)
                 Else
-                    ServiceRegistry.GetSlot08().cdia(consultas, -1, -1)
+                    ServiceRegistry.GetSlot08().AppendRow(consultas, -1, -1)
                 End If
 
                 Dim focusrow As Integer = gridVista.FocusedRowHandle
@@ -283,12 +287,12 @@ Public NotInheritable Class AllocationForm2
                 ' Nothing.
                 If Not ServiceRegistry.GetSlot08() Is Nothing Then
                     If ModeSwitch.EditValue = False Then
-                        ServiceRegistry.GetSlot08().cdju()
+                        ServiceRegistry.GetSlot08().RecalculateMargin()
                     Else
-                        ServiceRegistry.GetSlot08().cdjt()
+                        ServiceRegistry.GetSlot08().RecalculateFromPrice()
                     End If
                 ElseIf Not ServiceRegistry.GetSlot33() Is Nothing Then
-                    ServiceRegistry.GetSlot33().asox(focusrow)
+                    ServiceRegistry.GetSlot33().RecalculateRow(focusrow)
                 End If
 
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Be clickeado para continuar."), 5000)

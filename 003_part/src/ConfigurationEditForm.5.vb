@@ -279,8 +279,8 @@ Partial Public NotInheritable Class ConfigurationEditForm
             GridHelper.ShowWarningNotice(String.Empty)
             ProcessingState.PrimaryLayout.SelectedId = newRecordId
             ProcessingState.PrimaryLayout.SelectedName = NameTextEdit.Text
-            ServiceRegistry.GetSlot95.RefreshData()
-            ServiceRegistry.GetSlot95.RefreshLookUps()
+            ServiceRegistry.GetSlot95.LoadOpeningBalance()
+            ServiceRegistry.GetSlot95.ShowSummaryText()
             Me.Close()
         Catch ex As Exception
         End Try
@@ -292,8 +292,8 @@ Partial Public NotInheritable Class ConfigurationEditForm
             If detailId > 0 Then
                 ProcessingState.PrimaryRecord.DetailId = detailId
             End If
-            ServiceRegistry.GetSlot33.LoadRecord(ProcessingState.PrimaryRecord.RecordId, True, False)
-            ServiceRegistry.GetSlot33.RefreshView()
+            ServiceRegistry.GetSlot33.LoadRecordDetails(ProcessingState.PrimaryRecord.RecordId, True, False)
+            ServiceRegistry.GetSlot33.LoadTotals()
             Me.Close()
         Catch ex As Exception
         End Try
