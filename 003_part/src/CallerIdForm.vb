@@ -681,6 +681,18 @@ Public NotInheritable Class CallerIdForm
     End Sub
 
     ''' <summary>
+    ''' The record id of the checked entry button (its Tag, as OpenButton_Click opens it), or 0
+    ''' when none is checked or the checked one is an unknown caller's, whose Tag is the number.
+    ''' </summary>
+    Public ReadOnly Property IdSelezionato As Integer
+        Get
+            Dim checkedButton As DevExpress.XtraEditors.CheckButton = ProcessingState.FindChecked(GetEntryPanel)
+            If checkedButton Is Nothing OrElse checkedButton.Name.Contains("cX+") Then Return 0
+            Return AppHelper.ParseIntOrZero(checkedButton.Tag)
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Every panel control is cast to CheckButton. Any other control type ends in the Catch and
     ''' returns Nothing.
     ''' </summary>

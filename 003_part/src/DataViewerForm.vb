@@ -36,7 +36,7 @@ Public NotInheritable Class DataViewerForm
     Public SessionMode As System.Int32
     Private Sub DataViewerForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ServiceRegistry.SetSlot30(Nothing) : FormLauncher.SaveFormBounds(Me) : If ServiceRegistry.GetSlot08() IsNot Nothing Then ServiceRegistry.GetSlot08().cdih()
+            ServiceRegistry.SetSlot30(Nothing) : FormLauncher.SaveFormBounds(Me) : If ServiceRegistry.GetSlot08() IsNot Nothing Then ServiceRegistry.GetSlot08().MarkRefreshPending()
         Catch
         End Try
     End Sub

@@ -85,7 +85,7 @@ Public NotInheritable Class ItemDetailsForm
     End Sub
 
     Private Sub FillDescriptionButton_Click(sender As Object, e As EventArgs) Handles FillDescriptionButton.Click
-        ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().__n80a4561c928f33613002bc4f().Text
+        ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().TitleBox.Text
     End Sub
 
     ''' <summary>
@@ -95,7 +95,7 @@ Public NotInheritable Class ItemDetailsForm
         Try
             SchemeEdit.Text = "9"
             CountryOfOriginEdit.Text = "mercedes_czesci"
-            ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().__n80a4561c928f33613002bc4f().Text
+            ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().TitleBox.Text
 
         Catch ex As Exception
 

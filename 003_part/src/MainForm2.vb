@@ -534,4 +534,17 @@ Partial Public NotInheritable Class MainForm2
     Public Sub sistema_nuovaIns(ByVal documentId As Integer)
     End Sub
 
+    ''' <summary>
+    ''' The amount keypad's lookup button calls Controller.Run(). That step's code is not in the
+    ''' source either: the window stands as its own controller, and Run does nothing.
+    ''' </summary>
+    Friend ReadOnly Property Controller As MainForm2
+        Get
+            Return Me
+        End Get
+    End Property
+
+    Public Sub Run()
+    End Sub
+
 End Class

@@ -240,6 +240,13 @@ Partial Public NotInheritable Class RecordEditForm2
         Me.SecondButton = New DevExpress.XtraBars.BarButtonItem()
         Me.FourthButton = New DevExpress.XtraBars.BarButtonItem()
         Me.BaseAmountItem = New DevExpress.XtraBars.BarEditItem()
+        Me.experiencia_laboral = New DevExpress.XtraEditors.LookUpEdit() With {.Visible = False}
+        Me.calismaprogOlayTipi1 = New DevExpress.XtraEditors.LookUpEdit() With {.Visible = False}
+        Me.calismaprogKonu1 = New DevExpress.XtraEditors.TextEdit() With {.Visible = False}
+        Me.calismaprogAciklama1 = New DevExpress.XtraEditors.TextEdit() With {.Visible = False}
+        Me.calismaprogBitisTarih1 = New DevExpress.XtraEditors.DateEdit() With {.Visible = False}
+        Me.calismaprogCari1 = New DevExpress.XtraEditors.TextEdit() With {.Visible = False}
+        Me.calismaprogYetkili1 = New DevExpress.XtraEditors.TextEdit() With {.Visible = False}
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.AutoScroll = True
@@ -259,7 +266,8 @@ Partial Public NotInheritable Class RecordEditForm2
             Me.RateEdit2, Me.CodeEdit, Me.InfoEdit1, Me.InfoEdit2, Me.ValueEdit, Me.RateEdit,
             Me.ThirteenthTextBox, Me.TenthTextEdit, Me.EleventhTextEdit, Me.BaseAmountEdit, Me.ExtraEntry1, Me.ExtraEntry2,
             Me.ExtraEntry3, Me.ExtraEntry4, Me.ExtraEntry5, Me.TotalTextEdit, Me.VatRateTextEdit, Me.SecondCheckBox,
-            Me.SurchargeEdit, Me.ReferenceEdit})
+            Me.SurchargeEdit, Me.ReferenceEdit, Me.experiencia_laboral, Me.calismaprogOlayTipi1, Me.calismaprogKonu1, Me.calismaprogAciklama1,
+            Me.calismaprogBitisTarih1, Me.calismaprogCari1, Me.calismaprogYetkili1})
         Me._grid1.MainView = Me._gridView2
         layout.Controls.AddRange(New System.Windows.Forms.Control() {Me._grid1, Me._calc1, Me._group1, Me._group2})
         Dim tabs As New DevExpress.XtraTab.XtraTabControl()

@@ -7,6 +7,18 @@ Partial Public NotInheritable Class RecordEditForm2
     Inherits XtraForm
 
     Dim _isDirty As Boolean
+    ''' <summary>
+    ''' What CheckableTreeForm (opened by the button that checks SearchLookUp and FirstLookUp)
+    ''' hands back when it saves: the file names of the invoices its user checked, with actif set,
+    ''' before it calls index_form. The code that imported them is not in the source, so index_form
+    ''' does nothing here and that job stops at what the tree form itself does.
+    ''' </summary>
+    Public actif As Boolean
+    Public L_new As List(Of String)
+
+    Public Sub index_form()
+    End Sub
+
 #Region "Fonksiyonlar"
     Private Sub SaveRecord(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Try

@@ -7,6 +7,16 @@ Imports DevExpress.XtraSplashScreen
 Partial Public Class RecordEditForm2
     Inherits XtraForm
 
+    ''' <summary>
+    ''' DataTreeForm (opened by ShowReport) hands over the bill of material chosen in its tree and
+    ''' shows its success alert when gb_Result is set. The code of that update is not in the source,
+    ''' so Update_Profile_ContentImage does nothing and gb_Result stays False.
+    ''' </summary>
+    Public gb_Result As Boolean
+
+    Public Sub Update_Profile_ContentImage(ByVal groupId As Integer, ByVal isExport As Boolean)
+    End Sub
+
     Private Sub OpenRecord(sender As Object, e As EventArgs)
         Try
             If _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144745669))) Is DBNull.Value Then

@@ -148,4 +148,14 @@ Partial NotInheritable Class RecordEditForm2
     Friend WithEvents SecondButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents FourthButton As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BaseAmountItem As DevExpress.XtraBars.BarEditItem
+    ' Set or read only by the windows this form opens, and shown by nothing here: the cost centre
+    ' AssignmentDialog reads, and the work-programme entry RecordEditorForm7 fills in (event type,
+    ' subject, description, end date, account and contact).
+    Friend WithEvents experiencia_laboral As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents calismaprogOlayTipi1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents calismaprogKonu1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calismaprogAciklama1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calismaprogBitisTarih1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents calismaprogCari1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calismaprogYetkili1 As DevExpress.XtraEditors.TextEdit
 End Class

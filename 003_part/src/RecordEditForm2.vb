@@ -267,6 +267,16 @@ Partial Public NotInheritable Class RecordEditForm2
     Public _publicFlag1 As Boolean
     Public IsActive As Boolean
     ''' <summary>
+    ''' ExportHelper's line writer: the document's partner is the client chosen in SearchLookUp
+    ''' (the client PricingForm reads), 0 when none is.
+    ''' </summary>
+    Friend ReadOnly Property PartnerId As Integer
+        Get
+            If GridHelper.ValidateSearchLookUpEdit(SearchLookUp, String.Empty, False, False) Then Return CInt(SearchLookUp.EditValue)
+            Return 0
+        End Get
+    End Property
+    ''' <summary>
     ''' The amounts are Decimal, so 0.1 + 0.2 gives exactly 0.3 with no binary rounding error. Every
     ''' amount starts at 0.
     ''' </summary>

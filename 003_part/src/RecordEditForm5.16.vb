@@ -17,6 +17,16 @@ Partial Public NotInheritable Class RecordEditForm5
     Private _reversalMode As Short
     Public ReadAmountsEnabled As Boolean
     Public KeepOriginalPrice As Boolean
+    ''' <summary>
+    ''' ExportHelper's line writer: the document's partner is the customer chosen in
+    ''' ProductSearchLookUp, 0 when none is, as the line pricing here reads it.
+    ''' </summary>
+    Friend ReadOnly Property PartnerId As Integer
+        Get
+            If GridHelper.ValidateSearchLookUpEdit(ProductSearchLookUp, String.Empty, False, False) Then Return CInt(ProductSearchLookUp.EditValue)
+            Return 0
+        End Get
+    End Property
     Private _supplyPrice As Decimal
 
     Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs)

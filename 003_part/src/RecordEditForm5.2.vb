@@ -362,6 +362,9 @@ Partial Public NotInheritable Class RecordEditForm5
         Me.TrackingCheck = New DevExpress.XtraEditors.CheckEdit()
         Me.MainCodeTextEdit = New DevExpress.XtraEditors.TextEdit()
         Me.DetailTextEdit = New DevExpress.XtraEditors.TextEdit()
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit() With {.Visible = False}
+        Me.lkupIDKar = New DevExpress.XtraEditors.LookUpEdit() With {.Visible = False}
+        Me.__nf80303c5853a063a428b57d6 = New DevExpress.XtraEditors.LookUpEdit() With {.Visible = False}
         Dim layout As New System.Windows.Forms.FlowLayoutPanel()
         layout.Dock = System.Windows.Forms.DockStyle.Fill
         layout.AutoScroll = True
@@ -390,7 +393,8 @@ Partial Public NotInheritable Class RecordEditForm5
             Me.FieldTextEdit1, Me.FieldTextEdit2, Me.FieldTextEdit3, Me.FieldTextEdit4, Me.SizeTextEdit, Me.VolumeEdit,
             Me.PackageTextEdit, Me.OriginTextEdit, Me.ModelTextEdit, Me.VolumeTextEdit, Me.ObservationTextEdit, Me.ThirdLookUp,
             Me.RecordNumberEdit, Me.MainLookUp, Me.PercentTextEdit, Me.HeaderTextEdit, Me.DeliveryLookUp, Me.GetTextBox3,
-            Me.ActiveCheckEdit, Me.TrackingCheck, Me.MainCodeTextEdit, Me.DetailTextEdit})
+            Me.ActiveCheckEdit, Me.TrackingCheck, Me.MainCodeTextEdit, Me.DetailTextEdit, Me.TextEdit1, Me.lkupIDKar,
+            Me.__nf80303c5853a063a428b57d6})
         Me.MainGrid.MainView = Me.MainGridView
         layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.DetailGridView})
         layout.Controls.Add(New DevExpress.XtraGrid.GridControl() With {.MainView = Me.LinesGridView})

@@ -7,6 +7,18 @@ Partial Public NotInheritable Class RecordEditForm5
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public DocumentSign As Short
+    ''' <summary>
+    ''' What TreeSelectionForm hands back when it saves: the category ids its user checked, with
+    ''' ReplaceExisting set (and the root category in TextEdit1), before it calls
+    ''' ProcessCategories. The code that applied them is not in the source, so ProcessCategories
+    ''' does nothing here and that job stops at what the tree form itself does.
+    ''' </summary>
+    Public ReplaceExisting As Boolean
+    Public CategoryIds As List(Of String)
+
+    Public Sub ProcessCategories()
+    End Sub
+
 #Region "EVENTS"
 
     Private Sub OnFocusedRowChanged(

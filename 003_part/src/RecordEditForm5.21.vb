@@ -14,6 +14,16 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Public GroupingMode As Byte
 
+    ''' <summary>
+    ''' DataTreeForm (opened by OnExportClick) hands over the bill of material chosen in its tree
+    ''' and shows its success alert when IsConnectLocal is set. The code of that update is not in
+    ''' the source, so SetProfileGroup does nothing and IsConnectLocal stays False.
+    ''' </summary>
+    Public IsConnectLocal As Boolean
+
+    Public Sub SetProfileGroup(ByVal groupId As Integer, ByVal isExport As Boolean)
+    End Sub
+
 #End Region
 
     Private Sub OnNumericKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

@@ -147,4 +147,10 @@ Partial Public NotInheritable Class RecordEditForm5
     Friend WithEvents TrackingCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents MainCodeTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents DetailTextEdit As DevExpress.XtraEditors.TextEdit
+    ' Set or read only by the windows this form opens, and shown by nothing here: the root
+    ' category TreeSelectionForm hands over, the employee on leave ItemEditForm5 reads, and the
+    ' object RecordGridForm63 filters its clients by.
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lkupIDKar As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents __nf80303c5853a063a428b57d6 As DevExpress.XtraEditors.LookUpEdit
 End Class

@@ -383,12 +383,12 @@ Public NotInheritable Class RecordGridForm53
                     If DataAccess.SettingsKey.GetValue("divaprezzi", False) = 1 Then
                         RemoteSync.PublishPackage(_viewMode, String.Empty)
 
-                    ElseIf Not ServiceRegistry.GetSlot06().AggiornaPrezziCheck.Checked Then
+                    ElseIf Not ServiceRegistry.GetSlot06().PublishCheck.Checked Then
                         GridHelper.ShowTimedAlert("Prezzi Iva non aggiornati", 10000)
 
                     Else
 
-                        WooCommerceSync.UpdateVisibilityAsync(_viewMode, ServiceRegistry.GetSlot06().PickBoxV.Text, True, True)
+                        WooCommerceSync.UpdateVisibilityAsync(_viewMode, ServiceRegistry.GetSlot06().ReferenceBox.Text, True, True)
                     End If
                 End If
 
