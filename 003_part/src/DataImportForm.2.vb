@@ -194,7 +194,7 @@ Partial Public NotInheritable Class DataImportForm
                             End If
 
                             startIndex = line.IndexOf("%")
-                            endIndex = line.IndexOf("%")
+                            endIndex = line.LastIndexOf("%")
                             If startIndex > -1 And endIndex > -1 Then
                                 CurrentTable.TargetName = line.Substring(startIndex + 1, endIndex - startIndex - 1).Trim()
                             End If
@@ -244,6 +244,33 @@ Partial Public NotInheritable Class DataImportForm
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' Rebuilds the link lists from the mapping file's "@" lines. A link line names its source
+    ''' table and key column joined by the key separator, then AssignmentOperator, the foreign
+    ''' table, IgnoredColumnMarker and the foreign column: the form the link columns take. The
+    ''' lists are parallel, one entry per link, names without their wrapper; a line that does not
+    ''' split so is logged and left out.
+    ''' </summary>
+    Private Sub ParseLinkLines()
+        Dim separator As String = CallerVerifier.GetString2(-1144066343)
+        CombinedKeys.Clear() : LinkSources.Clear() : LinkTargets.Clear() : ForeignTables.Clear() : ForeignAliases.Clear()
+        For Each line As String In LinkLines
+            Dim sourceKey As String = String.Empty, foreignTable As String = String.Empty, foreignAlias As String = String.Empty
+            Dim sourceTable As String = String.Empty, sourceColumn As String = String.Empty
+            SplitBetweenMarkers(line, foreignTable, foreignAlias, sourceKey, True)
+            If sourceKey.Length = 0 Then Continue For
+            SplitOnDelimiter(sourceKey, sourceTable, sourceColumn, separator)
+            If sourceTable.Length = 0 Or sourceColumn.Length = 0 Or foreignTable.Length = 0 Or foreignAlias.Length = 0 Then Continue For
+            sourceTable = AppHelper.RemoveWrapper(sourceTable)
+            sourceColumn = AppHelper.RemoveWrapper(sourceColumn)
+            LinkSources.Add(sourceTable)
+            LinkTargets.Add(sourceColumn)
+            CombinedKeys.Add(sourceTable & separator & sourceColumn)
+            ForeignTables.Add(AppHelper.RemoveWrapper(foreignTable))
+            ForeignAliases.Add(AppHelper.RemoveWrapper(foreignAlias))
+        Next
+    End Sub
 
     ' Releases the loaded tables when the form closes; no piece held it.
     Private Sub DisposeTables(ByVal tables As List(Of DataTable))

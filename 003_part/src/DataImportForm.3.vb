@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 Partial Public NotInheritable Class DataImportForm
     Inherits XtraForm
 
-    Dim ExecutedScripts As List(Of String)
+    Dim ExecutedScripts As New List(Of String)
     Dim LinkedTables As List(Of String)
 
     ''' <summary>
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class DataImportForm
                 columnName = AppHelper.RemoveWrapper(columns(x))
                 Dim key As String = tableName & CallerVerifier.GetString2(-1144066343) & columnName
                 Dim matchCount As Integer = 0
-                ' CombinedKeys, LinkedTables and ForeignAliases are parallel lists indexed
+                ' CombinedKeys, ForeignTables and ForeignAliases are parallel lists indexed
                 ' together. A match is followed along its chain of linked table and alias until
                 ' the next key is not found (position 0) or the chain reaches entry 0. The last
                 ' link visited is used in the expression.
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class DataImportForm
                         matchCount += 1
                         Dim position As Integer = i
                         Do
-                            linkedTable = LinkedTables.Item(position)
+                            linkedTable = ForeignTables.Item(position)
                             linkedAlias = ForeignAliases.Item(position)
                             Dim nextKey As String = AppHelper.RemoveWrapper(linkedTable) & CallerVerifier.GetString2(-1144066343) & AppHelper.RemoveWrapper(linkedAlias)
                             Dim nextPosition As Integer = 0

@@ -9,11 +9,11 @@ Imports System.IO
 Partial Public NotInheritable Class DataImportForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private PendingTableNames As List(Of String)
+    Private PendingTableNames As New List(Of String)
 
-    Private LinkLines As List(Of String)
+    Private LinkLines As New List(Of String)
 
-    Private ForeignTables As List(Of String)
+    Private ForeignTables As New List(Of String)
 
     Private Function BuildColumnGroups(ByVal table As DataTable) As List(Of ColumnGroup)
         Dim column As DataColumn

@@ -190,6 +190,21 @@ Partial Public NotInheritable Class DataImportForm
     End Function
 
 
+    ''' <summary>
+    ''' The id column of a mapped table: the TargetName its mapping line names (the column inserts
+    ''' leave out and updates key on), wrapped for SQL when wrapped is set; empty for a table no
+    ''' mapping names.
+    ''' </summary>
+    Private Function GetTableAlias(ByVal tableName As String, ByVal wrapped As Boolean) As String
+        For Each mapping As ColumnMapping In SourceTables
+            If AppHelper.RemoveWrapper(mapping.JobId) = AppHelper.RemoveWrapper(tableName) Then
+                If wrapped Then Return AppHelper.EnsureWrapped(mapping.TargetName)
+                Return mapping.TargetName
+            End If
+        Next
+        Return String.Empty
+    End Function
+
     Public Function FindTable(ByVal tableName As String, ByVal tables As List(Of DataTable)) As DataTable
         Try
             For tableIndex As Integer = 0 To tables.Count - 1

@@ -8,7 +8,161 @@ Partial Public NotInheritable Class DataImportForm
 
     'Một bảng dữ liệu nguồn chứa thông tin về cấu trúc của bảng
     'một bảng chứa dữ liệu cần so sánh về sự tồn tại của dữ liệu khi so sánh có phụ thuộc
-    Private KeyColumns As List(Of String)
+    Private KeyColumns As New List(Of String)
+
+    ''' <summary>
+    ''' The files every run reads must exist: the mapping file in PathBox and the reference file in
+    ''' PasswordBox. A missing one is logged and stops the run; RunComparison's third file, in
+    ''' UserBox, is checked where it is loaded.
+    ''' </summary>
+    Private Function ValidateInputs() As Boolean
+        If Not File.Exists(PathBox.Text) Then
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537450) & PathBox.Text, FileGridView, Nothing, String.Empty, False)
+            Return False
+        End If
+        If Not File.Exists(PasswordBox.Text) Then
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537397) & PasswordBox.Text, FileGridView, Nothing, String.Empty, False)
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Loads each mapped table of the database file at databasePath into loadedTables, in the
+    ''' order of the mappings, since the comparisons and the sync pair the lists by position. A
+    ''' table is read whole: its SELECT is kept in SourcePath (ApplyPrimaryKey reloads it through
+    ''' that) and its column layout in Result; then the link lines add their link columns. A missing
+    ''' file or a table that does not load ends the import with False, which the caller logs.
+    ''' sourceKey and targetKey are the two texts RunImport hands on from its caller (DateRangeForm5:
+    ''' the end and start of its date range); no mapping line names a column they would bound, so
+    ''' they select nothing here.
+    ''' </summary>
+    Private Function ImportTablesWithLinks(ByVal databasePath As String, ByVal mappings As List(Of ColumnMapping), ByVal loadedTables As List(Of DataTable), ByVal sourceKey As String, ByVal targetKey As String) As Boolean
+        If Not File.Exists(databasePath) Then
+            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537397) & databasePath, FileGridView, Nothing, String.Empty, False)
+            Return False
+        End If
+        Dim fileConnection As OleDbConnection = DataAccess2.OpenConnection(databasePath)
+        If fileConnection Is Nothing Then Return False
+        Try
+            Dim fileCommand As New OleDbCommand(String.Empty, fileConnection)
+            For index As Integer = 0 To mappings.Count - 1
+                Dim mapping As ColumnMapping = mappings(index)
+                mapping.SourcePath = "SELECT * FROM " & mapping.JobId
+                If mapping.ExcludedColumns Is Nothing Then mapping.ExcludedColumns = String.Empty
+                Dim table As DataTable = DataAccess2.ExecuteCommandToTable(mapping.SourcePath, mapping.JobId, databasePath, fileCommand)
+                If table Is Nothing Then
+                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142099035) & mapping.JobId & CallerVerifier.GetString2(-1142535785), FileGridView, Nothing, String.Empty, False)
+                    Return False
+                End If
+                mapping.Result = ReadColumnLayout(table)
+                mappings(index) = mapping
+                loadedTables.Add(table)
+            Next
+            AddLinkColumns(loadedTables)
+            Return True
+        Catch ex As Exception
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString, FileGridView, Nothing, String.Empty, False)
+            Return False
+        Finally
+            fileConnection.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Reads the tables of an XML file, as RunImport saves them (schema and link columns
+    ''' included), in the order of the mappings. A table the file lacks is added as Nothing, which
+    ''' the comparison logs as missing.
+    ''' </summary>
+    Private Function LoadXmlTables(ByVal xmlPath As String, ByVal mappings As List(Of ColumnMapping), ByVal loadedTables As List(Of DataTable)) As Boolean
+        Try
+            Dim data As New DataSet
+            data.ReadXml(xmlPath)
+            For index As Integer = 0 To mappings.Count - 1
+                Dim mapping As ColumnMapping = mappings(index)
+                Dim table As DataTable = Nothing
+                If data.Tables.Contains(mapping.JobId) Then table = data.Tables(mapping.JobId)
+                If mapping.ExcludedColumns Is Nothing Then mapping.ExcludedColumns = String.Empty
+                If table IsNot Nothing Then mapping.Result = ReadColumnLayout(table)
+                mappings(index) = mapping
+                loadedTables.Add(table)
+            Next
+            Return True
+        Catch ex As Exception
+            GridHelper.AddTimestampedLogRow(ex.Message.ToString, FileGridView, Nothing, String.Empty, False)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The layout the schema comparisons read, one entry per column: name, type name, size
+    ''' (MaxLength, -1 when the source gives none) and whether it takes nulls. A DataTable keeps no
+    ''' precision or scale, so those read 0 on both sides.
+    ''' </summary>
+    Private Function ReadColumnLayout(ByVal table As DataTable) As ProcessingState.ColumnBuffers
+        Dim layout As New ProcessingState.ColumnBuffers With {.ColumnNames = New ArrayList, .ColumnTypes = New ArrayList, .ColumnSizes = New ArrayList,
+            .MaxLengths = New ArrayList, .Precisions = New ArrayList, .Scales = New ArrayList, .ColumnFlags = New ArrayList}
+        For Each column As DataColumn In table.Columns
+            layout.ColumnNames.Add(column.ColumnName)
+            layout.ColumnTypes.Add(column.DataType.Name)
+            layout.ColumnSizes.Add(column.MaxLength)
+            layout.MaxLengths.Add(column.MaxLength)
+            layout.Precisions.Add(0)
+            layout.Scales.Add(0)
+            layout.ColumnFlags.Add(column.AllowDBNull)
+        Next
+        Return layout
+    End Function
+
+    ''' <summary>
+    ''' For every link whose source table was loaded, adds to that table the two columns the sync
+    ''' reads: key, AssignmentOperator, foreign table, IgnoredColumnMarker, foreign column, holding
+    ''' the foreign column of the row the key points at (BuildColumnGroups and FillMappedValues
+    ''' match rows through it); and the same key with the table and column the link chain ends at
+    ''' and ExcludedSuffix, holding the value at the chain's end (the join keys BuildJoinKeys
+    ''' names). The chain is followed as BuildJoinKeys follows it, each link at most once.
+    ''' </summary>
+    Private Sub AddLinkColumns(ByVal tables As List(Of DataTable))
+        Dim separator As String = CallerVerifier.GetString2(-1144066343)
+        For link As Integer = 0 To LinkSources.Count - 1
+            Dim table As DataTable = FindTable(AppHelper.EnsureWrapped(LinkSources(link)), tables)
+            If table Is Nothing OrElse Not table.Columns.Contains(LinkTargets(link)) Then Continue For
+            Dim chain As New List(Of Integer) From {link}
+            Dim position As Integer = CombinedKeys.IndexOf(ForeignTables(link) & separator & ForeignAliases(link))
+            Do While position > 0 AndAlso Not chain.Contains(position)
+                chain.Add(position)
+                position = CombinedKeys.IndexOf(ForeignTables(position) & separator & ForeignAliases(position))
+            Loop
+            Dim last As Integer = chain(chain.Count - 1)
+            Dim directName As String = LinkTargets(link) & AssignmentOperator & ForeignTables(link) & IgnoredColumnMarker & ForeignAliases(link)
+            Dim chainName As String = LinkTargets(link) & AssignmentOperator & ForeignTables(last) & IgnoredColumnMarker & ForeignAliases(last) & ExcludedSuffix
+            If Not table.Columns.Contains(directName) Then table.Columns.Add(directName, GetType(Object))
+            If Not table.Columns.Contains(chainName) Then table.Columns.Add(chainName, GetType(Object))
+            For Each row As DataRow In table.Rows
+                Dim value As Object = row(LinkTargets(link))
+                For stepIndex As Integer = 0 To chain.Count - 1
+                    value = LinkedValue(chain(stepIndex), value, tables)
+                    If stepIndex = 0 Then row(directName) = value
+                Next
+                row(chainName) = value
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The foreign column of a link's foreign table in the row whose id column (GetTableAlias)
+    ''' holds key; DBNull when the key is empty or the table, its columns or the row are missing.
+    ''' </summary>
+    Private Function LinkedValue(ByVal link As Integer, ByVal key As Object, ByVal tables As List(Of DataTable)) As Object
+        Dim foreignTable As DataTable = FindTable(AppHelper.EnsureWrapped(ForeignTables(link)), tables)
+        Dim idColumn As String = GetTableAlias(ForeignTables(link), False)
+        If AppHelper.IsNullOrEmptyValue(key) OrElse foreignTable Is Nothing Then Return DBNull.Value
+        If Not foreignTable.Columns.Contains(idColumn) OrElse Not foreignTable.Columns.Contains(ForeignAliases(link)) Then Return DBNull.Value
+        For Each candidate As DataRow In foreignTable.Rows
+            If candidate(idColumn).ToString = key.ToString Then Return candidate(ForeignAliases(link))
+        Next
+        Return DBNull.Value
+    End Function
 
     Private Function RunComparison() As Boolean
         Try

@@ -41,7 +41,7 @@ Partial Public NotInheritable Class DataImportForm
 #End Region
 
 #Region "Μεταβλητές"
-    Private PendingScripts As List(Of String)
+    Private PendingScripts As New List(Of String)
 
 #End Region
 

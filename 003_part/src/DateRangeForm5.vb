@@ -3,7 +3,7 @@ Public Class DateRangeForm5
         Try
             ' The end date is passed first and the start date second, each converted from its
             ' dd.MM.yyyy text. Any failure is swallowed, so the click then does nothing.
-            ServiceRegistry.GetSlot52().SearchByDateRange(AppHelper.SwapDayMonthFormat(EndDateEdit.Text), AppHelper.SwapDayMonthFormat(StartDateEdit.Text))
+            ServiceRegistry.GetSlot52().RunImport(AppHelper.SwapDayMonthFormat(EndDateEdit.Text), AppHelper.SwapDayMonthFormat(StartDateEdit.Text))
         Catch
         End Try
     End Sub
