@@ -87,4 +87,35 @@ Partial Public NotInheritable Class ContactEditForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The card-terminal requests the payment-type routes send, one per payment provider (type 1:
+    ''' RunFirstAsync and RunFourthAsync, type 6: RunSecondAsync and RunFifthAsync, type 4:
+    ''' RunThirdAsync). The providers' terminal services are payment services outside this program
+    ''' and are not rebuilt: this is a plain stand-in for them that takes no payment and answers
+    ''' every request as refused, in the request's memo.
+    ''' </summary>
+    Private Sub RunFirstAsync(referenceEdit As TextEdit, resultMemo As MemoEdit, button As SimpleButton, apiKey As String)
+        RefuseTerminalRequest(1, resultMemo)
+    End Sub
+
+    Private Sub RunSecondAsync(referenceEdit As TextEdit, resultMemo As MemoEdit, button As SimpleButton, apiKey As String)
+        RefuseTerminalRequest(6, resultMemo)
+    End Sub
+
+    Private Sub RunThirdAsync(referenceEdit As TextEdit, resultMemo As MemoEdit, button As SimpleButton, apiKey As String)
+        RefuseTerminalRequest(4, resultMemo)
+    End Sub
+
+    Private Sub RunFourthAsync(referenceEdit As TextEdit, resultMemo As MemoEdit, button As SimpleButton, apiKey As String)
+        RefuseTerminalRequest(1, resultMemo)
+    End Sub
+
+    Private Sub RunFifthAsync(referenceEdit As TextEdit, resultMemo As MemoEdit, button As SimpleButton, apiKey As String)
+        RefuseTerminalRequest(6, resultMemo)
+    End Sub
+
+    Private Shared Sub RefuseTerminalRequest(paymentType As Integer, resultMemo As MemoEdit)
+        resultMemo.Text = "Refused: no card terminal of payment type " & paymentType.ToString & " is reachable (stand-in, no payment taken)"
+    End Sub
+
 End Class

@@ -10,7 +10,7 @@ Partial Class DataEditorForm
         Try
             Dim settings As String = SqlClauseBuilder.FindRowValue(TableLoader.bsem, CallerVerifier.GetString2(-1144019153), _serviceId)
             _receiptInfo = JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(settings, PaymentGateway2.JsonSettings)
-            Dim table As DataTable = Await PaymentGateway2.ExportTableAsync(PaymentGateway2.ParseResultByIdAsync(ProjectId), _receiptInfo, OwnboxInMarketingSendMail, PasswordInMarketingSendMail)
+            Dim table As DataTable = Await PaymentGateway2.ExportTableAsync(PaymentGateway2.GetProjectKey(ProjectId), _receiptInfo, OwnboxInMarketingSendMail, PasswordInMarketingSendMail)
             ' If this window is already open it is brought forward instead of opening a second
             ' one.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1142076124)) Then
@@ -77,7 +77,7 @@ Partial Class DataEditorForm
             Dim secondPercent As Integer = Convert.ToInt32(Convert.ToDecimal(txtSecondRate.EditValue) * 100)
             Dim limit As Integer = CInt(txtLimit.EditValue)
             succeeded = Await PaymentGateway2.ProcessPaymentAsync(ParentId, _serviceId, _stage, True, CInt(IIf(_isReadOnly, 0, 1)), firstPercent, secondPercent, limit, True, ViewMode, ItemId, txtReference.Text, Me,
-                                 MemoToLogInMarketingSendMail, MemoSubjectInMarketingSendMail, memoDetails, OwnboxInMarketingSendMail,
+                                 StatusLabel, StatusPictureEdit, memoDetails, OwnboxInMarketingSendMail,
                                  PasswordInMarketingSendMail, _pendingNote, CInt(IIf(chkDelay.Checked, 60, 0)), chkOption.Checked)
 
             ' RunRefreshAsync is an Async Sub and is not awaited, so this call returns at its

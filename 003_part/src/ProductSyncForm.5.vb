@@ -92,7 +92,7 @@ Partial Public NotInheritable Class ProductSyncForm
             GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, ResultGridView, Nothing, String.Empty, False)
 
             StartTime = Now
-            CategoriesUpdated = WooCommerceSync.BuildCategoryTable(Categories)
+            CategoriesUpdated = WooCommerceSync.BuildCategoryTable(Categories) IsNot Nothing
             Elapsed = Now.Subtract(StartTime)
             GridHelper.AddTimestampedLogRow(Math.Round(Elapsed.TotalSeconds, 3).ToString, ResultGridView, Nothing, String.Empty, False)
 

@@ -332,7 +332,7 @@ Partial Public NotInheritable Class PurchaseForm
 
             ' When prerequisites are met nothing further happens here. Any exception from the
             ' check is swallowed without a message.
-            If PrerequisitesMet() = False Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non ci sono commesse aperte a cui aggiornare lo stato delle righe!"), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation) : Exit Sub
+            If controlloVerificadatiOracle() = False Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non ci sono commesse aperte a cui aggiornare lo stato delle righe!"), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation) : Exit Sub
 
         Catch
 
