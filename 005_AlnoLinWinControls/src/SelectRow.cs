@@ -1874,6 +1874,8 @@ namespace AlnoLin.WinControls
                                         // it.
                                         roBindTable.ActiveQuery = AlnoLin.Data.ActiveQuery.UseSelectTextIfSortsExists;
                                         roBindTable.StartRead();
+                                        // Mono's DataGrid misses this read's reset (its CurrencyManager moves the position before the grid has the rows): re-sync it before marking.
+                                        if(roBindTable.CurrencyManager != null) roBindTable.CurrencyManager.Refresh();
                                         // Marks the current row of the new result in the grid.
                                         GridSelectRow();
                                         if(roBindTable.DataTable.Rows.Count > 0)
