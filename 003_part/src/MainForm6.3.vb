@@ -412,6 +412,9 @@ Partial Public NotInheritable Class AppHost
                 AppHelper.HandleDuplicateInstance()
             End If
             MainMenuHelper.LastResult &= CallerVerifier.GetString2(-1143660220)
+            ' The culture's name is a hidden string (its number here, which names no culture): as in
+            ' FormLauncher.ConfigureCulture, a culture that can't be made leaves the thread's own.
+            Try
             Dim sunshineCustomCulture As New Globalization.CultureInfo(CallerVerifier.GetString2(-1144886974))
             ' The clone is only compared against. The thread culture is replaced only when the
             ' short date or long time pattern differs.
@@ -427,6 +430,8 @@ Partial Public NotInheritable Class AppHost
                 BarStatic11.Caption = AppHelper.GetTodayShortDate()
                 BarStatic12.Caption = AppHelper.GetTimeOfDayText()
             End If
+            Catch ex As Globalization.CultureNotFoundException
+            End Try
             AppHelper.ApplyTooltipDelay()
             DataAccess.CheckAndUpgradeKey()
             ' The result is kept in IsDirty. Further down, a true value skips the transfer-menu

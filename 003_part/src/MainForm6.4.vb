@@ -40,7 +40,7 @@ Partial Public NotInheritable Class AppHost
             MainMenuHelper.LastResult = MainMenuHelper.LastResult & "" & MainMenuHelper.ServerAddress & Environment.NewLine
             MainMenuHelper.LastResult = MainMenuHelper.LastResult & "" & MainMenuHelper.UserName & Environment.NewLine
 
-            MainMenuHelper.DatabaseName = AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, "")
+            MainMenuHelper.DatabaseName = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "")
             tempTitle = AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, "CmdLine.dll")
             ' Restores a missing database from CmdLine.dll in the data folder.
             If Not File.Exists(MainMenuHelper.DatabaseName) And File.Exists(tempTitle) Then
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class AppHost
                 End Try
             ElseIf Not File.Exists(MainMenuHelper.DatabaseName) Then
                 ' Loops until the database file exists. Yes writes the diagnostics report and
-                ' shuts down; No asks for another folder and rebuilds the database path from it.
+                ' shuts down; No asks for another data folder and checks the stored app_db path again.
                 While File.Exists(MainMenuHelper.DatabaseName) = False
                     ' The splash screen is closed first so it cannot cover the message box.
                     SplashScreenManager.CloseForm(False)
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class AppHost
                     Else
                         MainMenuHelper.ServerAddress = AppHelper.BrowseForFolder("C:\solvitia")
                         DataAccess.SettingsKey.SetValue("productive_path", MainMenuHelper.ServerAddress, RegistryValueKind.String)
-                        MainMenuHelper.DatabaseName = AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, "")
+                        MainMenuHelper.DatabaseName = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "")
                     End If
                 End While
 
