@@ -1,5 +1,6 @@
 ' Jobs that the program's own missing parts (issue 9) complete: the scale model setting, the
-' variance rows of ReportFilterForm11, and a report built on its empty resource set.
+' variance rows of ReportFilterForm11, a report built on its empty resource set, and the update
+' choice that the data-file check opens (ModeChoiceForm's job, done by LaunchChooserForm).
 Public Class OwnPartsTests
 
     <Fact>
@@ -37,5 +38,32 @@ Public Class OwnPartsTests
         Using report As New AcknowledgementReport()
             Assert.Null(report.DataSourceSchema)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DataFileCheckOffersBothUpdatesWithTheirVersions()
+        ' With the server's and this computer's version files both there, the check opens the
+        ' choice owned by the main window, each button showing its file's version. The check reads
+        ' the paths under hidden names (their numbers here), the choice under msfolder1/msfolder2.
+        Dim settings = DataAccess.SettingsKey
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "OwnPartsTests-" & Guid.NewGuid().ToString("N"))).FullName
+        DataAccess.SettingsKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\App.Tests.Update")
+        Try
+            For Each entry In {({"-1144011262", "msfolder1", "2.1"}), ({"-1144172690", "msfolder2", "2.0"})}
+                Dim file_ = Path.Combine(folder, entry(1) & ".xml")
+                File.WriteAllText(file_, "<app><versionapp>" & entry(2) & "</versionapp></app>")
+                DataAccess.SettingsKey.SetValue(entry(0), file_)
+                DataAccess.SettingsKey.SetValue(entry(1), file_)
+            Next
+            ProcessingState.CheckDataFiles()
+            Dim choice = AppHost.AppHost.OwnedForms.OfType(Of LaunchChooserForm)().Single()
+            Assert.Equal({"2.1", "2.0"}, {choice.sbtan.Text, choice.sbtab.Text})
+            choice.Close()
+        Finally
+            DataAccess.SettingsKey.Close()
+            DataAccess.SettingsKey = settings
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\App.Tests.Update")
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 End Class

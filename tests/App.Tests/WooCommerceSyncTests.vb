@@ -1,0 +1,119 @@
+Imports System.Net
+Imports System.Text
+Imports System.Threading.Tasks
+Imports Microsoft.Win32
+Imports WooCommerceNET
+Imports WooCommerceNET.WooCommerce.v3
+
+''' <summary>
+''' The WooCommerce product sync's read of the shop, WooCommerceSync.GetProductsAsync as
+''' ProductImportForm and ProductSyncForm run it, and the shop check the sync runs first
+''' (SetFlagAsync, joined by issue 9), against a local listener that stands for the shop. The shop
+''' URL and key pair are the program's registry settings (under the sync's names and the check's):
+''' the test points them at the listener and puts the settings key back afterwards. Here, as on the program's window
+''' thread, the awaits resume through the WinForms synchronization context, so the test turns that
+''' thread's message loop until the requests are done.
+''' </summary>
+Public Class WooCommerceSyncTests
+    Implements IDisposable
+
+    Private Const TestKey As String = "Software\App.Tests.WooCommerce"
+    Private ReadOnly _savedSettings As RegistryKey = DataAccess.SettingsKey
+    Private ReadOnly _listener As New HttpListener()
+    Private ReadOnly _requests As New List(Of Specialized.NameValueCollection)
+    Private ReadOnly _paths As New List(Of String)
+
+    Public Sub New()
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim shopUrl = "http://127.0.0.1:" & CType(probe.LocalEndpoint, IPEndPoint).Port & "/wp-json/wc/v3/"
+        probe.Stop()
+        _listener.Prefixes.Add(shopUrl)
+        _listener.Start()
+        DataAccess.SettingsKey = Registry.CurrentUser.CreateSubKey(TestKey)
+        DataAccess.SettingsKey.SetValue("WebSiteAdd", shopUrl)
+        DataAccess.SettingsKey.SetValue("ConsumerKey", "ck_test")
+        DataAccess.SettingsKey.SetValue("ConsumerSecret", "cs_test")
+        DataAccess.SettingsKey.SetValue("webDomain", shopUrl)
+        DataAccess.SettingsKey.SetValue("ck", "ck_test")
+        DataAccess.SettingsKey.SetValue("cs", "cs_test")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _listener.Close()
+        DataAccess.SettingsKey.Close()
+        Registry.CurrentUser.DeleteSubKeyTree(TestKey)
+        DataAccess.SettingsKey = _savedSettings
+    End Sub
+
+    ''' <summary>Answers the requests, one page each, keeping each request's path and query.</summary>
+    Private Async Function ServeAsync(status As Integer, ParamArray pages() As String) As Task
+        For Each page In pages
+            Dim context = Await _listener.GetContextAsync()
+            _paths.Add(context.Request.Url.AbsolutePath)
+            _requests.Add(context.Request.QueryString)
+            Dim body = Encoding.UTF8.GetBytes(page)
+            context.Response.StatusCode = status
+            context.Response.ContentType = "application/json"
+            context.Response.OutputStream.Write(body, 0, body.Length)
+            context.Response.Close()
+        Next
+    End Function
+
+    ''' <summary>The client as ProductImportForm makes it from the settings.</summary>
+    Private Shared Function ShopClient() As WCObject
+        Return New WCObject(New RestAPI(DataAccess.SettingsKey.GetValue("WebSiteAdd", String.Empty), DataAccess.SettingsKey.GetValue("ConsumerKey", String.Empty), DataAccess.SettingsKey.GetValue("ConsumerSecret", String.Empty), False))
+    End Function
+
+    ''' <summary>Turns the window's message loop, as the running program does, until work ends.</summary>
+    Private Shared Sub RunMessageLoopUntil(work As Task, failure As String)
+        Dim deadline = DateTime.Now.AddSeconds(10)
+        While Not work.IsCompleted AndAlso DateTime.Now < deadline
+            System.Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        End While
+        Assert.True(work.IsCompleted, failure)
+    End Sub
+
+    <Fact>
+    Public Sub ProductSyncReadsEveryPageOfTheShop()
+        Dim shop = ServeAsync(200,
+            "[{""id"":11,""sku"":""A-1"",""name"":""Chair"",""regular_price"":""12.50""},{""id"":12,""sku"":"""",""slug"":""table""}]",
+            "[{""id"":13,""sku"":""C-3"",""name"":""Lamp""}]",
+            "[]")
+        Dim products = WooCommerceSync.GetProductsAsync(ShopClient(), 2)
+        RunMessageLoopUntil(Task.WhenAll(shop, products), "fewer pages were asked for than the shop has")
+
+        ' Pages are asked for until one comes back empty, each signed with the settings' key.
+        Assert.All(_paths, Sub(requestPath) Assert.Equal("/wp-json/wc/v3/products", requestPath))
+        Assert.Equal({"1", "2", "3"}, _requests.Select(Function(query) query("page")))
+        Assert.All(_requests, Sub(query) Assert.Equal({"2", "ck_test"}, {query("per_page"), query("oauth_consumer_key")}))
+        Assert.Equal({11UL, 12UL, 13UL}, products.Result.Select(Function(product) product.id.Value))
+        Assert.Equal({"A-1", "", "C-3"}, products.Result.Select(Function(product) product.sku))
+        Assert.Equal(12.5D, products.Result(0).regular_price.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ProductSyncGivesNothingWhenTheShopRefusesTheKey()
+        Dim shop = ServeAsync(401, "{""code"":""woocommerce_rest_cannot_view"",""message"":""Sorry, you cannot list resources."",""data"":{""status"":401}}")
+        Dim products = WooCommerceSync.GetProductsAsync(ShopClient(), 2)
+        RunMessageLoopUntil(Task.WhenAll(shop, products), "the shop's answer was not read")
+        Assert.Null(products.Result)
+    End Sub
+
+    <Fact>
+    Public Sub ShopCheckAsksTheSettingsShopForItsCategories()
+        ' True when the shop answers the category list, False when it refuses the key.
+        Dim answered = ServeAsync(200, "[{""id"":5,""name"":""Chairs"",""slug"":""chairs""}]")
+        Dim check = WooCommerceSync.SetFlagAsync(False)
+        RunMessageLoopUntil(Task.WhenAll(answered, check), "the shop check sent no request")
+        Assert.True(check.Result)
+        Assert.Equal({"/wp-json/wc/v3/products/categories"}, _paths)
+        Assert.Equal("ck_test", _requests(0)("oauth_consumer_key"))
+
+        Dim refused = ServeAsync(401, "{""code"":""woocommerce_rest_cannot_view"",""message"":""Sorry, you cannot list resources.""}")
+        check = WooCommerceSync.SetFlagAsync(False)
+        RunMessageLoopUntil(Task.WhenAll(refused, check), "the shop's refusal was not read")
+        Assert.False(check.Result)
+    End Sub
+End Class
