@@ -243,7 +243,8 @@ namespace DevExpress.XtraEditors
 
         public bool Checked { get { return CheckState == CheckState.Checked; } set { CheckState = value ? CheckState.Checked : CheckState.Unchecked; } }
         public CheckState CheckState { get { return Properties.GetStateByValue(EditValue); } set { EditValue = Properties.GetValueByState(value); } }
-        public override string Text { get { return Properties.Caption; } set { Properties.Caption = value; } }
+        // Control's constructor reads Text before the editor has its properties.
+        public override string Text { get { return Properties == null ? base.Text : Properties.Caption; } set { Properties.Caption = value; } }
 
         protected override object ConvertEditValue(object value)
         {

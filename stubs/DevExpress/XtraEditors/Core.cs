@@ -35,11 +35,16 @@ namespace DevExpress.XtraEditors
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel(null);
         public string HtmlText { get { return Text; } set { Text = value; } }
+        // The designer measured its sizes at its own font, and the code sets sizes in the same pixels;
+        // the font that stands in for it here measures otherwise, so the layout keeps the designer's pixels.
+        public new AutoScaleMode AutoScaleMode { get { return base.AutoScaleMode; } set { } }
     }
 
     public partial class XtraUserControl : UserControl
     {
         public XtraUserControl() { Appearance.Changed += (s, e) => BaseControl.ApplyAppearance(this, Appearance); }
+        // Keeps the designer's pixels, as XtraForm does.
+        public new AutoScaleMode AutoScaleMode { get { return base.AutoScaleMode; } set { } }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel(null);
     }

@@ -1,0 +1,149 @@
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports Microsoft.Win32
+
+''' <summary>
+''' Forms and a report of the program opened as its users open them, under Xvfb: the editors show
+''' the stored settings, a grid shows the rows its form read, a bar item's click reloads them, and
+''' a report exports the rows its query filled. The data sits in the settings key and in a SQLite
+''' file that the OLE DB stand-in opens where the program opens its Access file.
+''' </summary>
+Public Class FormJobsTests
+    Implements IDisposable
+
+    Private Const TestKey As String = "Software\App.Tests\FormJobs"
+    Private ReadOnly _savedSettings As RegistryKey = DataAccess.SettingsKey
+    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "FormJobsTests-" & Guid.NewGuid().ToString("N") & ".db")
+
+    Public Sub New()
+        DataAccess.IsDirty = False
+        DataAccess.SettingsKey = Registry.CurrentUser.CreateSubKey(TestKey)
+        File.WriteAllBytes(_path, New Byte() {})
+        DataAccess2.ConnectionString = DataAccess2.TestConnectionString(_path)
+        DataAccess2.SharedConnection = DataAccess2.OpenConnection(_path)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DataAccess2.SharedConnection.Close()
+        DataAccess.SettingsKey.Close()
+        Registry.CurrentUser.DeleteSubKeyTree(TestKey)
+        DataAccess.SettingsKey = _savedSettings
+        For Each file_ In Directory.GetFiles(Path.GetTempPath(), Path.GetFileName(_path) & "*")
+            File.Delete(file_)
+        Next
+    End Sub
+
+    Private Sub Run(ParamArray statements() As String)
+        Using connection As New OleDbConnection(DataAccess2.ConnectionString)
+            connection.Open()
+            For Each statement In statements
+                Using command As New OleDbCommand(statement, connection)
+                    command.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Sub Open(form As Form)
+        form.Show()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Private Shared Function BarButton(parent As Control, caption As String) As ToolStripItem
+        For Each strip In parent.Controls.OfType(Of ToolStrip)()
+            Dim item = strip.Items.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Text = caption)
+            If item IsNot Nothing Then Return item
+        Next
+        Return parent.Controls.Cast(Of Control)().Select(Function(c) BarButton(c, caption)).FirstOrDefault(Function(i) i IsNot Nothing)
+    End Function
+
+    <Fact>
+    Public Sub ConnectionSettingsFormShowsTheStoredServerInItsEditors()
+        DataAccess.SettingsKey.SetValue("Server_auto", 1, RegistryValueKind.DWord)
+        DataAccess.SettingsKey.SetValue("Server_ip1", "db.example.test")
+        DataAccess.SettingsKey.SetValue("Server_bd1", "Stock")
+        DataAccess.SettingsKey.SetValue("Server_user1", "clerk")
+        DataAccess.SettingsKey.SetValue("AdminPass1", "30")
+        Using form As New ConnectionSettingsForm()
+            Open(form)
+            Assert.Equal("db.example.test", Find(Of Control)(form, "ServerCombo").Text)
+            Assert.Equal("Stock", Find(Of Control)(form, "ServerBox").Text)
+            Assert.Equal("clerk", Find(Of Control)(form, "DatabaseBox").Text)
+            Assert.Equal("30", Find(Of Control)(form, "PortSpin").Text)
+            ' Manual settings stored as on: the group of server editors is enabled and shown, and
+            ' the editors lie inside the window the code sized (450 pixels wide).
+            Dim group = Find(Of Control)(form, "ConnectionGroup")
+            Assert.True(group.Enabled AndAlso group.Visible)
+            For Each name In {"ServerCombo", "PortSpin"}
+                Dim editor = Find(Of Control)(form, name)
+                Assert.True(form.ClientRectangle.Contains(form.RectangleToClient(editor.RectangleToScreen(editor.ClientRectangle))), name)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettingsForm11ShowsThePairsOfItsSettingsFileInItsGrids()
+        Dim settingsFile = _path & ".amc"
+        File.WriteAllText(settingsFile, "<Settings><XmlVag>101=Cash desk;102=Main bank</XmlVag><XmlVaw>7=Fees</XmlVaw></Settings>")
+        DataAccess.SettingsKey.SetValue("BackOfficeAppName", settingsFile)
+        Using form As New SettingsForm11()
+            Open(form)
+            Dim items = CType(Find(Of GridControl)(form, "ItemsGrid").MainView, GridView)
+            Assert.Equal(2, items.DataRowCount)
+            Assert.Equal({"101", "102"}, {items.GetRowCellValue(0, "Value"), items.GetRowCellValue(1, "Value")})
+            Assert.Equal("Main bank", items.GetRowCellValue(1, "Caption"))
+            Dim details = CType(Find(Of GridControl)(form, "DetailGrid").MainView, GridView)
+            Assert.Equal("Fees", details.GetRowCellValue(0, "Caption"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GridForm7ReloadItemOnItsBarBringsInRowsAddedSinceItOpened()
+        Run("CREATE TABLE receipts (Id INTEGER, ReceiptNo TEXT, Total DECIMAL)",
+            "INSERT INTO receipts VALUES (1, 'R-0001', 121)",
+            "INSERT INTO receipts VALUES (2, 'R-0002', 242)")
+        Using form As New GridForm7("SELECT Id, ReceiptNo, Total FROM receipts ORDER BY Id", "Receipts")
+            Open(form)
+            Dim view = CType(Find(Of GridControl)(form, "Grid").MainView, GridView)
+            Assert.Equal(2, view.DataRowCount)
+            Run("INSERT INTO receipts VALUES (3, 'R-0003', 9.5)")
+            ' The bar item whose handler is ReloadData; its caption is the designer's.
+            BarButton(form, "Configuração").PerformClick()
+            Application.DoEvents()
+            Assert.Equal(3, view.DataRowCount)
+            Assert.Equal("R-0003", view.GetRowCellValue(2, "ReceiptNo"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ListingReportExportsToPdfTheRowsItsQueryFilled()
+        ' ListingReport's fields are hidden strings, so its columns carry their numbers.
+        Run("CREATE TABLE listing (""-1144377140"" TEXT, ""-1144785250"" TEXT, ""-1144795152"" TEXT)",
+            "INSERT INTO listing VALUES ('ART-001', 'Blue vase', 'Ceramics')",
+            "INSERT INTO listing VALUES ('ART-002', 'Red bowl', 'Glass')")
+        ' As its caller does: the query's table, copied into a data set, is the report's data member.
+        Dim data As New DataSet
+        data.Tables.Add(DataAccess2.FillDataTable("SELECT * FROM listing", "def").Copy())
+        Dim pdf = _path & ".pdf"
+        Using report As New ListingReport()
+            report.DataSource = data
+            report.DataMember = data.Tables(0).TableName
+            report.ExportToPdf(pdf)
+        End Using
+        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = reader.StandardOutput.ReadToEnd()
+        reader.WaitForExit()
+        Dim lines = text.Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Contains(lines, Function(l) l.Contains("ART-001") AndAlso l.Contains("Blue vase") AndAlso l.Contains("Ceramics"))
+        Assert.Contains(lines, Function(l) l.Contains("ART-002") AndAlso l.Contains("Red bowl") AndAlso l.Contains("Glass"))
+    End Sub
+End Class
