@@ -132,7 +132,7 @@ Partial Public NotInheritable Class BandedReport2
         XRTableCell83 = New DevExpress.XtraReports.UI.XRTableCell()
         XRTableCell84 = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellTen = New DevExpress.XtraReports.UI.XRTableCell()
-        HeaderTitleCell = New DevExpress.XtraReports.UI.XRTableCell()
+        XRTableCell85 = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellTwo = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellThirteen = New DevExpress.XtraReports.UI.XRTableCell()
         HeaderRowCellEleven = New DevExpress.XtraReports.UI.XRTableCell()

@@ -163,14 +163,17 @@ namespace DevExpress.XtraEditors
 
         protected static bool IsNull(object v) { return v == null || v is DBNull; }
 
+        // While the designer code initializes the properties (BeginInit..EndInit) the value is set without events.
         protected virtual void OnEditValueChanging(ChangingEventArgs e)
         {
+            if (properties.IsLoading) return;
             EditValueChanging?.Invoke(this, e);
             properties.RaiseEditValueChanging(this, e);
         }
 
         protected virtual void OnEditValueChanged()
         {
+            if (properties.IsLoading) return;
             EditValueChanged?.Invoke(this, EventArgs.Empty);
             properties.RaiseEditValueChanged(this, EventArgs.Empty);
             Modified?.Invoke(this, EventArgs.Empty);
