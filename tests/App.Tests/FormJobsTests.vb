@@ -1,8 +1,6 @@
 Imports System.Data
 Imports System.Diagnostics
 Imports System.Windows.Forms
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Grid
 Imports Microsoft.Win32
 
 ''' <summary>
@@ -54,10 +52,6 @@ Public Class FormJobsTests
         Next
     End Sub
 
-    Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
-        Return CType(form.Controls.Find(name, True).Single(), T)
-    End Function
-
     Private Shared Function BarButton(parent As Control, caption As String) As ToolStripItem
         For Each strip In parent.Controls.OfType(Of ToolStrip)()
             Dim item = strip.Items.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Text = caption)
@@ -75,17 +69,15 @@ Public Class FormJobsTests
         DataAccess.SettingsKey.SetValue("AdminPass1", "30")
         Using form As New ConnectionSettingsForm()
             Open(form)
-            Assert.Equal("db.example.test", Find(Of Control)(form, "ServerCombo").Text)
-            Assert.Equal("Stock", Find(Of Control)(form, "ServerBox").Text)
-            Assert.Equal("clerk", Find(Of Control)(form, "DatabaseBox").Text)
-            Assert.Equal("30", Find(Of Control)(form, "PortSpin").Text)
+            Assert.Equal("db.example.test", form.ServerCombo.Text)
+            Assert.Equal("Stock", form.ServerBox.Text)
+            Assert.Equal("clerk", form.DatabaseBox.Text)
+            Assert.Equal(30D, form.PortSpin.Value)
             ' Manual settings stored as on: the group of server editors is enabled and shown, and
             ' the editors lie inside the window the code sized (450 pixels wide).
-            Dim group = Find(Of Control)(form, "ConnectionGroup")
-            Assert.True(group.Enabled AndAlso group.Visible)
-            For Each name In {"ServerCombo", "PortSpin"}
-                Dim editor = Find(Of Control)(form, name)
-                Assert.True(form.ClientRectangle.Contains(form.RectangleToClient(editor.RectangleToScreen(editor.ClientRectangle))), name)
+            Assert.True(form.ConnectionGroup.Enabled AndAlso form.ConnectionGroup.Visible)
+            For Each editor As Control In New Control() {form.ServerCombo, form.PortSpin}
+                Assert.True(form.ClientRectangle.Contains(form.RectangleToClient(editor.RectangleToScreen(editor.ClientRectangle))), editor.Name)
             Next
         End Using
     End Sub
@@ -97,12 +89,10 @@ Public Class FormJobsTests
         DataAccess.SettingsKey.SetValue("BackOfficeAppName", settingsFile)
         Using form As New SettingsForm11()
             Open(form)
-            Dim items = CType(Find(Of GridControl)(form, "ItemsGrid").MainView, GridView)
-            Assert.Equal(2, items.DataRowCount)
-            Assert.Equal({"101", "102"}, {items.GetRowCellValue(0, "Value"), items.GetRowCellValue(1, "Value")})
-            Assert.Equal("Main bank", items.GetRowCellValue(1, "Caption"))
-            Dim details = CType(Find(Of GridControl)(form, "DetailGrid").MainView, GridView)
-            Assert.Equal("Fees", details.GetRowCellValue(0, "Caption"))
+            Assert.Equal(2, form.ItemsView.DataRowCount)
+            Assert.Equal({"101", "102"}, {form.ItemsView.GetRowCellValue(0, "Value"), form.ItemsView.GetRowCellValue(1, "Value")})
+            Assert.Equal("Main bank", form.ItemsView.GetRowCellValue(1, "Caption"))
+            Assert.Equal("Fees", form.DetailView.GetRowCellValue(0, "Caption"))
         End Using
     End Sub
 
@@ -111,13 +101,15 @@ Public Class FormJobsTests
         Run("CREATE TABLE receipts (Id INTEGER, ReceiptNo TEXT, Total DECIMAL)",
             "INSERT INTO receipts VALUES (1, 'R-0001', 121)",
             "INSERT INTO receipts VALUES (2, 'R-0002', 242)")
+        ' GridForm7 lists what the query its opener hands it returns (the program's opener,
+        ' FormLauncher.OpenDetailPreview, builds that query from hidden strings).
         Using form As New GridForm7("SELECT Id, ReceiptNo, Total FROM receipts ORDER BY Id", "Receipts")
             Open(form)
-            Dim view = CType(Find(Of GridControl)(form, "Grid").MainView, GridView)
+            Dim view = form.GridView
             Assert.Equal(2, view.DataRowCount)
             Run("INSERT INTO receipts VALUES (3, 'R-0003', 9.5)")
-            ' The bar item whose handler is ReloadData; its caption is the designer's.
-            BarButton(form, "Configuração").PerformClick()
+            ' A click on the bar's button for ReloadItem, whose handler is ReloadData.
+            BarButton(form, form.ReloadItem.Caption).PerformClick()
             Application.DoEvents()
             Assert.Equal(3, view.DataRowCount)
             Assert.Equal("R-0003", view.GetRowCellValue(2, "ReceiptNo"))
@@ -130,7 +122,8 @@ Public Class FormJobsTests
         Run("CREATE TABLE listing (""-1144377140"" TEXT, ""-1144785250"" TEXT, ""-1144795152"" TEXT)",
             "INSERT INTO listing VALUES ('ART-001', 'Blue vase', 'Ceramics')",
             "INSERT INTO listing VALUES ('ART-002', 'Red bowl', 'Glass')")
-        ' As its caller does: the query's table, copied into a data set, is the report's data member.
+        ' As its caller ReportFilterForm3 does: the query's table, copied into a data set, is the
+        ' report's data member (that caller's own query names MySQL schemas the data file lacks).
         Dim data As New DataSet
         data.Tables.Add(DataAccess2.FillDataTable("SELECT * FROM listing", "def").Copy())
         Dim pdf = _path & ".pdf"
