@@ -132,7 +132,7 @@ Partial Public NotInheritable Class BatchSaveForm
         UpdateOptionVisibility()
     End Sub
 
-    Private Sub OnKeyDownShowHelp(aa As Object, ByVal [as] As KeyEventArgs) Handles MyBase.Load, Me.KeyDown
+    Private Sub OnKeyDownShowHelp(aa As Object, ByVal [as] As KeyEventArgs) Handles Me.KeyDown
         If [as].KeyCode = Keys.F9 Then
             DevExpress.XtraEditors.XtraMessageBox.Show(Translate("Create by calvebex : ") + CStr(230), Translate("Pesan dari system"), Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End If

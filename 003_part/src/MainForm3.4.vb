@@ -58,7 +58,7 @@ Partial Public Class MainForm3
     ''' swallowed; if the registry write throws, the flag stays flipped but visibility is not
     ''' refreshed.
     ''' </summary>
-    Private Sub OnFormLoad(sender As Object, e As KeyEventArgs) Handles MyBase.Load, Me.KeyDown
+    Private Sub OnFormLoad(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.F10 And e.Alt And e.Shift Then
                 ' The flag is flipped before saving, so the registry gets the new state as a

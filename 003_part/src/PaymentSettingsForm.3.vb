@@ -356,7 +356,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub OnShortcutKeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.Load, Me.KeyDown
+    Private Sub OnShortcutKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
             ' Alt+Shift+F10 or Alt+Shift+T only reveals these panels, including the raw JSON. No
             ' shortcut here hides them again.
