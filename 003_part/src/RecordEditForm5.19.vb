@@ -255,7 +255,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Sub CheckDateRange(sender As Object, e As EventArgs)
+    Private Sub CheckDateRange(sender As Object, e As EventArgs) Handles StartDateEdit.EditValueChanged
         ' The form is marked dirty before the check, so it stays marked even if a query throws.
         _isDirty = True
         Try

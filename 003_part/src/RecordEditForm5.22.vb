@@ -32,7 +32,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     End Function
 
-    Private Sub ApplyRowStyle(sender As Object, e As RowStyleEventArgs)
+    Private Sub ApplyRowStyle(sender As Object, e As RowStyleEventArgs) Handles MainGridView.RowStyle
         Try
             Dim View As GridView = CType(sender, GridView)
 
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Sub OnToggleDetailViewClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub OnToggleDetailViewClick(sender As Object, e As ItemClickEventArgs) Handles DetailViewCheckItem.ItemClick
         If DetailViewCheckItem.Checked Then
             CType(AppHost.AppHost.DetailForm, Form).Show(Me)
             ' The detail form is filled with the focused row right after it is shown.
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' Rows highlighted as reserved (positive fsorfoid) can't be edited. The editor is cancelled
     ''' for them.
     ''' </summary>
-    Private Sub CancelLockedRowEdit(sender As Object, e As CancelEventArgs)
+    Private Sub CancelLockedRowEdit(sender As Object, e As CancelEventArgs) Handles MainGridView.ShowingEditor
         Try
             Dim fsorfoidColumn As GridColumn = MainGridView.Columns.ColumnByFieldName("fsorfoid")
             If (Not MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, fsorfoidColumn) Is DBNull.Value) Then

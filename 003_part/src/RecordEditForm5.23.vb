@@ -344,7 +344,7 @@ Partial Public NotInheritable Class RecordEditForm5
         SelectAllRows(Nothing, Nothing)
     End Sub
 
-    Private Sub LookupByCode(sender As Object, e As KeyEventArgs)
+    Private Sub LookupByCode(sender As Object, e As KeyEventArgs) Handles FilterTextEdit.KeyDown
 
         If e.KeyCode = Keys.Enter Then
             Try
