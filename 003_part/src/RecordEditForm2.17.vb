@@ -145,7 +145,7 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
     Private Sub OnInvalidValue(sender As Object, e As InvalidValueExceptionEventArgs)
     End Sub
-    Private Sub OnValidateEditor(sender As Object, e As BaseContainerValidateEditorEventArgs)
+    Private Sub OnValidateEditor(sender As Object, e As BaseContainerValidateEditorEventArgs) Handles _gridView2.ValidatingEditor
         Try
             Dim view As GridView = DirectCast(sender, GridView)
             If view.FocusedColumn.FieldName = CallerVerifier.GetString2(-1144309511) Then

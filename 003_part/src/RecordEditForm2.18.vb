@@ -9,7 +9,7 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' column's name. Many of its own writes raise this event again, so the flag guards below
     ''' decide which of those re-entries do anything.
     ''' </summary>
-    Private Sub OnGridCellValueChanged(sender As Object, e As CellValueChangedEventArgs)
+    Private Sub OnGridCellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles _gridView2.CellValueChanged
 
         Dim unitFactor As Decimal
         Dim sqlReader As SqlClient.SqlDataReader

@@ -82,7 +82,7 @@ Partial Public NotInheritable Class RecordEditForm2
         End Try
     End Sub
 
-    Private Sub OnActiveEditorShown(sender As Object, e As EventArgs)
+    Private Sub OnActiveEditorShown(sender As Object, e As EventArgs) Handles _gridView2.ShownEditor
         Try
             Dim ctlView As GridView = sender
             If ctlView.FocusedColumn.FieldName = CallerVerifier.GetString2(-1144315611) Then

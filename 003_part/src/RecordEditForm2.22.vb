@@ -253,7 +253,7 @@ Partial Public Class RecordEditForm2
 
         End Try
     End Function
-    Private Sub ColorRow(sender As Object, e As RowStyleEventArgs)
+    Private Sub ColorRow(sender As Object, e As RowStyleEventArgs) Handles _gridView2.RowStyle
         Try
 
 
@@ -383,7 +383,7 @@ Partial Public Class RecordEditForm2
 
         End Try
     End Sub
-    Private Sub ToggleViewer(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleViewer(sender As Object, e As ItemClickEventArgs) Handles ToolbarCheckItem.ItemClick
         If ToolbarCheckItem.Checked Then
             AppHost.AppHost.GetViewerForm().Show(Me)
             RefreshGroupSelection(_gridView2.FocusedRowHandle)

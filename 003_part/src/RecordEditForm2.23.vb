@@ -196,7 +196,7 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
 
 
-    Private Sub HighlightMatchingCells(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub HighlightMatchingCells(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles _gridView2.RowCellStyle
         Try
             ' The cell text is compared with the translated phrase, so the highlight follows the
             ' current UI language.
