@@ -138,7 +138,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Async Sub ConfirmSaveCurrent(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Async Sub ConfirmSaveCurrent(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles NinthBarButton2.ItemClick
         Try
             NinthBarButton2().Enabled = False
             If HasPendingChanges() Then

@@ -14,7 +14,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' next real edit is swallowed. Writes made without the flag, or with Flag24 instead, are
     ''' handled like user edits.
     ''' </summary>
-    Private Sub HandleCellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub HandleCellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles BandedGridView1.CellValueChanged
         Try
             ' While loading, every change is ignored, but the Finally block still runs.
             If Me._isLoading Then Exit Sub

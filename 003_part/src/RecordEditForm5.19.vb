@@ -10,7 +10,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Public PriceFactor As Short
 
-    Private Sub OnInitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
+    Private Sub OnInitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles GridView1.InitNewRow
         ' An exception in any write skips all the defaults after it.
         Try
 
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
         End Try
     End Sub
-    Private Sub OnValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs)
+    Private Sub OnValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles GridView1.ValidateRow
         Try
             Dim view As GridView
             view = CType(sender, GridView)

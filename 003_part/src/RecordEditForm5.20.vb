@@ -268,7 +268,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Sub OnLookUpChanged(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub OnLookUpChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles StatusLookUp.EditValueChanged
         _isDirty = True
         If GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, False) Then
             UpdateButtonEnabled(StatusLookUp, ClearButton)

@@ -189,13 +189,13 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Sub ToggleColumnVisibility(sender As Object, e As EventArgs)
+    Private Sub ToggleColumnVisibility(sender As Object, e As EventArgs) Handles CheckEditor01.CheckStateChanged
         ' CBool of a CheckState is False only for Unchecked. Checked and Indeterminate both show
         ' the column.
         MainGridView.Columns(CallerVerifier.GetString2(-1144309511)).Visible = CBool(CheckEditor01.CheckState)
     End Sub
 
-    Private Sub ToggleCustomizationForm(sender As Object, e As EventArgs)
+    Private Sub ToggleCustomizationForm(sender As Object, e As EventArgs) Handles CheckEditor02.CheckedChanged
         If CheckEditor02.Checked Then
             ' ShowCustomization has to run first, because CustomizationForm is only there once the
             ' form is shown.
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class RecordEditForm5
         _isDirty = True
     End Sub
 
-    Private Sub OnEditRecordClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub OnEditRecordClick(sender As Object, e As ItemClickEventArgs) Handles ToolbarButton07.ItemClick
         Try
             ' Id 0 means no record is selected. A warning is shown and no form is opened.
             If _selectedId = 0 Then

@@ -270,7 +270,7 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
 
 
-    Private Sub OnSearchKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnSearchKeyDown(sender As Object, e As KeyEventArgs) Handles SearchTextEdit.KeyDown
         If e.KeyCode = Keys.Enter Then
 
             Try

@@ -76,7 +76,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
 
     End Sub
-    Private Sub SyncTargetEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncTargetEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox01.CheckedChanged
         Try
             ' The timer runs only while CheckBox01 is checked.
             RefreshTimer01.Enabled = CheckBox01.Checked

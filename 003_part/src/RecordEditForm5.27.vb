@@ -163,7 +163,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' Checked switches two text columns to the memo editor. Unchecked sets ColumnEdit to Nothing,
     ''' which brings back each column's default editor. Errors are ignored.
     ''' </summary>
-    Private Sub ToggleEditorColumns(sender As Object, e As EventArgs)
+    Private Sub ToggleEditorColumns(sender As Object, e As EventArgs) Handles SecondCheckEdit.CheckedChanged
         Try
             If SecondCheckEdit.Checked = True Then
                 LinesView.Columns(CallerVerifier.GetString2(-1144123753)).ColumnEdit = RepoMemoEdit1

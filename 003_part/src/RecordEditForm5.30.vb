@@ -29,7 +29,7 @@ Partial Public NotInheritable Class RecordEditForm5
         End Try
     End Sub
 
-    Private Async Sub OnSaveItemClickAsync(sender As Object, e As ItemClickEventArgs)
+    Private Async Sub OnSaveItemClickAsync(sender As Object, e As ItemClickEventArgs) Handles FifthBarButton.ItemClick
         Try
             FifthBarButton.Enabled = False
             LinesGridView.CloseEditor()
