@@ -16,7 +16,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Dim _savedQuantity As Decimal
 
-    Private Sub OnInitNewRow(sender As Object, e As InitNewRowEventArgs)
+    Private Sub OnInitNewRow(sender As Object, e As InitNewRowEventArgs) Handles _gridView2.InitNewRow
         Try
             If _isLocked = True Then
                 _flag11 = True
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class RecordEditForm2
         End Try
     End Sub
 
-    Private Sub OnValidateRow(sender As Object, e As ValidateRowEventArgs)
+    Private Sub OnValidateRow(sender As Object, e As ValidateRowEventArgs) Handles _gridView2.ValidateRow
         Try
             Dim ctlView As GridView = sender
             GridHelper.ValidateNonZeroInteger(ctlView, CallerVerifier.GetString2(-1144315611), e)
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class RecordEditForm2
         End Try
     End Sub
 
-    Private Sub ValidateDateRange(sender As Object, e As EventArgs)
+    Private Sub ValidateDateRange(sender As Object, e As EventArgs) Handles DateEditor.EditValueChanged
         _isEdited = True
         Try
             If DateEditor.DateTime <> Nothing AndAlso Not (DateEditor.DateTime >= DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144153147)) And DateEditor.EditValue <= DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144153203))) Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144848049)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class RecordEditForm2
         _isEdited = True
     End Sub
 
-    Private Sub OnFocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs)
+    Private Sub OnFocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles _gridView2.FocusedRowChanged
         Try
             If IsLoading = True Then Exit Sub
             If MinLevel = 1 Then

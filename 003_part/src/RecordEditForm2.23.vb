@@ -28,13 +28,13 @@ Partial Public NotInheritable Class RecordEditForm2
         End Try
     End Sub
 
-    Private Sub ToggleColumnVisibility(sender As Object, e As EventArgs)
+    Private Sub ToggleColumnVisibility(sender As Object, e As EventArgs) Handles FirstCheckBox.CheckStateChanged
         ' A CheckState converts to Boolean as nonzero equals True, so both Checked and
         ' Indeterminate show the column and only Unchecked hides it.
         _gridView2.Columns("Spalte_Übersetzungskontrolle_UA").Visible = firstCheckBox.CheckState
     End Sub
 
-    Private Sub ToggleCustomizationForm(sender As Object, e As EventArgs)
+    Private Sub ToggleCustomizationForm(sender As Object, e As EventArgs) Handles SecondCheckBox.CheckedChanged
         If secondCheckBox.Checked Then
             _gridView2.ShowCustomization()
 

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class RecordEditForm2
 #End Region
 #Region "Events"
 
-    Private Sub OnSearchKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnSearchKeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles entryText24.KeyDown
         If e.KeyCode = Keys.Enter Then
             Try
                 If entryText24.Text.Trim.Length = 0 Then
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub OnAddRowAltClick(sender As Object, e As System.EventArgs)
         Call RefreshSearchLookUp(True)
     End Sub
-    Private Sub ShowRecordInfo(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowRecordInfo(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles EleventhToolbarButton.ItemClick
         Try
 
             ' The preview is built only for a positive record id. Any error is ignored.

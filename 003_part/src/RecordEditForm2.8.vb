@@ -40,7 +40,7 @@ Partial Public NotInheritable Class RecordEditForm2
         End Try
 
     End Sub
-    Private Sub OnSaveClicked(sender As Object, e As ItemClickEventArgs)
+    Private Sub OnSaveClicked(sender As Object, e As ItemClickEventArgs) Handles FifthButton.ItemClick
         Try
 
             FifthButton.Enabled = False
