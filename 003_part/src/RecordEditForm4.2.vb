@@ -181,7 +181,7 @@ Partial Public NotInheritable Class RecordEditForm4
         Catch
         End Try
     End Sub
-    Private Sub Save(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub Save(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddButtonItem.ItemClick
         Try
             ' The button stays disabled while the save runs, so a second click cannot submit
             ' twice. Finally re-enables it on every path, including a failed validation.
