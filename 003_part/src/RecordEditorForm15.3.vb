@@ -252,7 +252,7 @@ Partial Public NotInheritable Class RecordEditorForm15
 
     End Sub
 
-    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles DetailTabs.SelectedPageChanged
         Try
             If e.Page Is HistoryTab Then LoadFormData()
         Catch ex As Exception

@@ -234,7 +234,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         End Try
     End Sub
 
-    Private Sub OpenReportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenReportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ResetItem.ItemClick
         Try
             ' Same feature 93 right as the batch update, but checked with its own key for the
             ' report.
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class RecordEditorForm15
 
     End Sub
 
-    Private Sub ShowDetails(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowDetails(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CancelItem.ItemClick
         Try
             ' Zero pending means there is nothing to show, so a 5 second alert replaces the grid.
             If PendingCount = 0 Then
