@@ -281,7 +281,7 @@ Partial Public NotInheritable Class RecordEditorForm25
 #End Region
 
 #Region "Cell Value Changed"
-    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs) Handles ItemsView.CellValueChanged
 
         Try
             If (e.Column.Name = "Amount") Then
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class RecordEditorForm25
 #End Region
 
 #Region "Row Validating"
-    Private Sub OnInitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
+    Private Sub OnInitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles ItemsView.InitNewRow
         Try
             ItemsView.SetRowCellValue(ItemsView.FocusedRowHandle, ItemsView.Columns("ValueType"), 0)
         Catch ex As Exception
@@ -363,7 +363,7 @@ Partial Public NotInheritable Class RecordEditorForm25
         End Try
     End Sub
 #Region "Validate Row"
-    Private Sub OnValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs)
+    Private Sub OnValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles ItemsView.ValidateRow
         Dim gridTmp As GridView
         Dim clm As GridColumn
         Dim valueReceived As Decimal
@@ -434,7 +434,7 @@ Partial Public NotInheritable Class RecordEditorForm25
 #End Region
 #End Region
 
-    Private Sub OnDateChanged(ByVal sender As Object, e As EventArgs)
+    Private Sub OnDateChanged(ByVal sender As Object, e As EventArgs) Handles DateEditor.EditValueChanged
         dirty = True
         Try
             If DateEditor.DateTime <> Nothing Then

@@ -72,7 +72,7 @@ Partial Public NotInheritable Class RecordEditorForm25
         End Try
     End Sub
 
-    Private Sub ValidateEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+    Private Sub ValidateEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles ItemsView.ValidatingEditor
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = sender
             ' Rows whose ObjectCode is DBNull skip these checks. Any exception is swallowed,
@@ -206,7 +206,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             GridHelper.ShowTimedAlert("Lỗi " & ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub RunReport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RunReport(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles GetPrintItem.ItemClick
         Try
             ' A recordId of 0 means the voucher has not been saved, and printing needs a stored
             ' record.
