@@ -4,7 +4,7 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class DataEntryForm3
     Inherits XtraForm
 
-    Private Sub SaveButtonClick(sender As Object, e As EventArgs)
+    Private Sub SaveButtonClick(sender As Object, e As EventArgs) Handles SaveButton.Click
         Dim lastCode As Integer
         Try
             If MainMenuHelper.SentinelValue = 657893 And IsCodeLongEnough() = True Then

@@ -104,7 +104,7 @@ Partial Public Class DataEntryForm3
 
 
 #Region "formSpecific"
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             If Not MainMenuHelper.IsFeatureAllowed(195, CallerVerifier.GetString2(-1144247508)) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & 195 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -151,7 +151,7 @@ Partial Public Class DataEntryForm3
         FormLauncher.OpenReportPreview(Me, String.Empty, CallerVerifier.GetString2(-1143509427), String.Empty)
     End Sub
 
-    Private Sub SyncEnabledWithCheckBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncEnabledWithCheckBox(ByVal sender As Object, ByVal e As EventArgs) Handles IZChk56.CheckedChanged
         VCINT.Enabled = IZChk56.Checked
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class DataEntryForm3
 
     End Sub
 
-    Private Sub OnToggleEnabledClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnToggleEnabledClick(ByVal sender As Object, ByVal e As EventArgs) Handles IZChkB1.CheckedChanged
         IZbS11.Enabled = Not IZChkB1.Checked
     End Sub
 #End Region

@@ -442,7 +442,7 @@ Partial Public NotInheritable Class DataEntryForm3
         ItemsView.ClearSelection()
     End Sub
 
-    Private Sub DeleteRowsOnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DeleteRowsOnKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ItemsView.KeyDown
         If e.KeyCode = Keys.Delete Then
             GridHelper.DeleteSelectedRows(ItemsView)
         End If
