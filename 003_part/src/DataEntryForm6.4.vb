@@ -187,7 +187,7 @@ Partial Public NotInheritable Class DataEntryForm6
         End Try
     End Sub
 
-    Private Sub OnCheckboxChanged(sender As Object, e As EventArgs)
+    Private Sub OnCheckboxChanged(sender As Object, e As EventArgs) Handles checkEdit1.CheckedChanged
         ' Checking Check34 disables these two fields. Text14 is also the first entry in
         ' orderEdits, so Clear all and Number all still write to it while it is disabled.
         textEdit5.Enabled = Not checkEdit1.Checked

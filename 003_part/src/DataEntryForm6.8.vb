@@ -28,7 +28,7 @@ Partial Public NotInheritable Class DataEntryForm6
         Catch
         End Try
     End Sub
-    Private Sub ToggleEnabledFromCheck(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleEnabledFromCheck(ByVal sender As Object, ByVal e As EventArgs) Handles checkEdit3.CheckedChanged
         groupControl3.Enabled = checkEdit3.Checked
     End Sub
     Private Sub LoadDelimitedFileClick(ByVal sender As Object, ByVal e As EventArgs)
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class DataEntryForm6
     Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs)
         gridView1.SelectAll()
     End Sub
-    Private Sub HandleGridKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub HandleGridKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles gridView1.KeyDown
         If e.KeyCode = Keys.Delete Then GridHelper.DeleteSelectedRows(gridView1)
     End Sub
     Private Sub ExportXmlClick(ByVal sender As Object, ByVal e As EventArgs)
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class DataEntryForm6
         Catch
         End Try
     End Sub
-    Private Sub ToggleAdvancedPanels(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleAdvancedPanels(ByVal sender As Object, ByVal e As EventArgs) Handles FirstCheckBox.CheckedChanged
         SetPagesVisible(FirstCheckBox.Checked)
     End Sub
     ''' <summary>
@@ -336,7 +336,7 @@ Partial Public NotInheritable Class DataEntryForm6
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143527779) + ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub ToggleControlVisibility(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleControlVisibility(ByVal sender As Object, ByVal e As EventArgs) Handles SecondCheckBox.CheckedChanged
         ColumnSearchControl.Visible = SecondCheckBox.Checked
     End Sub
 
