@@ -163,7 +163,7 @@ Partial Public NotInheritable Class DataEntryForm8
         End Try
     End Function
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs)
+    Private Sub OnSaveClick(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         ' When both conditions hold, only an error message is shown and nothing is submitted.
         If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144099316) Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144013994)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)

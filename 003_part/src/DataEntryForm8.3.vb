@@ -62,7 +62,7 @@ Partial Public NotInheritable Class DataEntryForm8
 
     End Sub
 
-    Private Async Sub btn_tracking_Click(sender As System.Object, e As System.EventArgs)
+    Private Async Sub btn_tracking_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton3.Click
 
         Try
             SimpleButton3.Enabled = False
