@@ -8,7 +8,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Them, sua, xoa"
-    Private Sub CopyEditValue(sender As Object, e As EventArgs)
+    Private Sub CopyEditValue(sender As Object, e As EventArgs) Handles CopyButton.Click
         CopyButton.Enabled = False
         TaxText.EditValue = RemarksText.EditValue
         CopyButton.Enabled = True

@@ -43,7 +43,7 @@ Partial Public NotInheritable Class DataEntryForm4
         End Try
     End Sub
 
-    Private Sub OnGroupACheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OnGroupACheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit_Check_A.CheckedChanged
         SetGroupAVisible(CheckEdit_Check_A.Checked)
     End Sub
 
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class DataEntryForm4
         GroupAFieldFour.Visible = visible
     End Sub
 
-    Private Sub OnGroupBCheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OnGroupBCheckedChanged(sender As Object, e As EventArgs) Handles CheckEdit_Check_B.CheckedChanged
         SetGroupBVisible(CheckEdit_Check_B.Checked)
     End Sub
 
@@ -121,12 +121,12 @@ Partial Public NotInheritable Class DataEntryForm4
         End If
     End Sub
 
-    Private Sub OnStartDateEdited(sender As Object, e As EventArgs)
+    Private Sub OnStartDateEdited(sender As Object, e As EventArgs) Handles EditTime_StartFromDate.EditValueChanged
         LabelControl_FoToDate.Text = AppHelper.GetGreekWeekdayName(EditTime_StartFromDate.DateTime)
         UpdateDayDifference()
     End Sub
 
-    Private Sub OnEndDateEdited(sender As Object, e As EventArgs)
+    Private Sub OnEndDateEdited(sender As Object, e As EventArgs) Handles FoDate_0.EditValueChanged
         LabelControl_ToDate.Text = AppHelper.GetGreekWeekdayName(FoDate_0.DateTime)
         UpdateDayDifference()
     End Sub
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class DataEntryForm4
         End If
     End Sub
 
-    Private Sub OnCustomEnabledChanged(sender As Object, e As EventArgs)
+    Private Sub OnCustomEnabledChanged(sender As Object, e As EventArgs) Handles CheckEdit_AllowTimeLab.CheckedChanged
         ' The delay lookup is editable only while the time allowance is checked.
         LookUpEdit_TimeDelay.Enabled = CheckEdit_AllowTimeLab.Checked
     End Sub
