@@ -290,7 +290,7 @@ Partial Public NotInheritable Class DataEntryForm2
         Catch
         End Try
     End Sub
-    Private Sub CommitAndSave(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub CommitAndSave(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ButtonItem5.ItemClick
         Try
             ' Closing the open editors pushes any half-typed cell value into its row before the
             ' rows are posted.

@@ -152,7 +152,7 @@ Partial Public NotInheritable Class DataEntryForm2
     End Sub
 
 #Region " selectionChangedTabPage "
-    Private Sub OnTabPageChanged(sender As Object, e As TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(sender As Object, e As TabPageChangedEventArgs) Handles _mainTabs.SelectedPageChanged
 
         Try
             ' Selecting this page reloads the dates and totals every time.
@@ -427,12 +427,12 @@ Partial Public NotInheritable Class DataEntryForm2
         End Try
 
     End Sub
-    Private Sub SuppressMasterRowError(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub SuppressMasterRowError(sender As Object, e As InvalidRowExceptionEventArgs) Handles _mainGridView.InvalidRowException
         ' No message box is shown for an invalid row. The column errors set during validation
         ' carry the message.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
-    Private Sub DeleteMasterOnDeleteKey(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub DeleteMasterOnDeleteKey(ByVal sender As Object, ByVal e As KeyEventArgs) Handles _mainGridView.KeyDown
         ' The Delete key uses the same confirmation as the delete command.
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
@@ -441,11 +441,11 @@ Partial Public NotInheritable Class DataEntryForm2
         End If
     End Sub
 
-    Private Sub SuppressDetailRowError(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub SuppressDetailRowError(sender As Object, e As InvalidRowExceptionEventArgs) Handles _historyGridView.InvalidRowException
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub DeleteDetailOnDeleteKey(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub DeleteDetailOnDeleteKey(ByVal sender As Object, ByVal e As KeyEventArgs) Handles _historyGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 GridHelper.CollectAndDeleteSelectedRows(_historyGridView, DeletedKeys, ChildKeyFieldName)
@@ -509,7 +509,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub IgnoreInvalidValue(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.InvalidValueExceptionEventArgs)
 
     End Sub
-    Private Sub ShowFieldError(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ShowFieldError(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextEdit4.Validating
         Try
             If e.Cancel Then
 

@@ -232,7 +232,7 @@ Partial Public NotInheritable Class DataEntryForm2
         OpenRowDetailDialog(Nothing, Nothing)
     End Sub
 
-    Private Sub InitializeNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
+    Private Sub InitializeNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles _mainGridView.InitNewRow
         Try
             If _mainGridView.DataRowCount = 0 Then
                 Dim reasonColumn As GridColumn = _mainGridView.Columns(CallerVerifier.GetString2(-1144123753))
@@ -422,7 +422,7 @@ Partial Public NotInheritable Class DataEntryForm2
         helper.Show()
     End Sub
 
-    Private Sub ToggleGlyphAndRefresh(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleGlyphAndRefresh(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles _optionCheckItem.CheckedChanged
         If _optionCheckItem.Checked Then
             _optionCheckItem.Glyph = ImageResources.GetBitmap0052()
         Else

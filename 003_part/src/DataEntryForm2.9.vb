@@ -158,7 +158,7 @@ Partial Public NotInheritable Class DataEntryForm2
         End Try
     End Sub
 
-    Private Sub ShowSelectionMessage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowSelectionMessage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles hm_ctl_homesource.ItemClick
         Try
             If _recordId > 0 Then
                 FormLauncher.ShowExportPreview(Me, CallerVerifier.GetString2(-1142051464) & _recordId.ToString & CallerVerifier.GetString2(-1144100262), CallerVerifier.GetString2(-1144216039), String.Empty)
@@ -286,7 +286,7 @@ Partial Public NotInheritable Class DataEntryForm2
         _isDirty = True
     End Sub
 
-    Private Sub ProcessCurrentRecord(sender As Object, e As EventArgs)
+    Private Sub ProcessCurrentRecord(sender As Object, e As EventArgs) Handles StatusCheckEdit.CheckedChanged
         AppHelper.UpdateCheckLabel(StatusCheckEdit)
     End Sub
 
@@ -353,7 +353,7 @@ Partial Public NotInheritable Class DataEntryForm2
         AppHelper.OpenFileWithSplash(FilePathTextEdit3.Text)
     End Sub
 
-    Private Sub SaveAndOpenEditForm(sender As Object, e As EventArgs)
+    Private Sub SaveAndOpenEditForm(sender As Object, e As EventArgs) Handles OpenEditorButton.Click
         Try
             ' Only a zero id stops here. The other launch handlers in this form require the id to
             ' be greater than zero.
