@@ -137,7 +137,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub ApplyPrimarySelection(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ApplyPrimarySelection(ByVal sender As Object, ByVal e As EventArgs) Handles RegionLookUp.EditValueChanged
         _isDirty = True
         If _isLoading Or _isUpdating Then Exit Sub
         Try
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub ApplyDetailSelection(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ApplyDetailSelection(ByVal sender As Object, ByVal e As EventArgs) Handles OwnerLookUp.EditValueChanged
         _isDirty = True
         If _isLoading Or _isUpdating Then Exit Sub
         Try
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub ApplySecondarySelection(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ApplySecondarySelection(ByVal sender As Object, ByVal e As EventArgs) Handles FilterLookUp.EditValueChanged
         _isDirty = True
         ' Unlike the other two lookup handlers, this one does not return while _isUpdating is set.
         ' Clearing FilterLookUp from those handlers still reaches the Else branch.
@@ -279,7 +279,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub DeletePrimaryOnKey(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub DeletePrimaryOnKey(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ItemsView.KeyDown
         If e.KeyCode = Keys.Delete Then
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Exit Sub
 
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub ValidatePrimaryRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs)
+    Private Sub ValidatePrimaryRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles ItemsView.ValidateRow
         Try
             Dim view As GridView = DirectCast(sender, GridView)
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144124964), e, True)
@@ -324,13 +324,13 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub HandlePrimaryInvalidRow(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs)
+    Private Sub HandlePrimaryInvalidRow(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs) Handles ItemsView.InvalidRowException
         ' NoAction suppresses the grid's own error dialog. The row stays invalid and keeps focus
         ' until corrected or cancelled.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub ValidateDetailRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs)
+    Private Sub ValidateDetailRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles SummaryView.ValidateRow
         Try
             Dim view As GridView = DirectCast(sender, GridView)
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144246930), e, True)
@@ -338,7 +338,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub HandleDetailInvalidRow(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs)
+    Private Sub HandleDetailInvalidRow(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs) Handles SummaryView.InvalidRowException
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
@@ -378,7 +378,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub DeleteDetailOnKey(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub DeleteDetailOnKey(ByVal sender As Object, ByVal e As KeyEventArgs) Handles SummaryView.KeyDown
         If e.KeyCode = Keys.Delete Then
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Exit Sub
 

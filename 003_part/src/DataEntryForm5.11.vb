@@ -146,7 +146,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
 #Region "NOTRAN"
 
-    Private Sub ValidateCodeEdit(sender As Object, e As CancelEventArgs)
+    Private Sub ValidateCodeEdit(sender As Object, e As CancelEventArgs) Handles MainTextEdit.Validating
         Try
             If e.Cancel = True Then
                 GetValidationProvider1.SetError(MainTextEdit, TranslationModule.Translate(CallerVerifier.GetString2(-1144196232)))

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub OnActivatedRefresh(sender As Object, e As EventArgs)
+    Private Sub OnActivatedRefresh(sender As Object, e As EventArgs) Handles Me.Activated
         ' The menu is rebuilt only for a saved record whose submenu has no visible links, so plain
         ' reactivation does not rebuild it. With And, HasNoVisibleLinks is also called when the id
         ' is 0.
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class DataEntryForm5
     Private Sub MarkDirtyOnGridChange(sender As Object, e As EventArgs)
         _isDirty = True
     End Sub
-    Private Sub SetDefaultNewRowValue(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
+    Private Sub SetDefaultNewRowValue(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles ItemsView.InitNewRow
         ' New item rows start with 1.0 in this column.
         ItemsView.SetRowCellValue(e.RowHandle, ItemsView.Columns(CallerVerifier.GetString2(-1144126548)), 1.0)
     End Sub
@@ -390,7 +390,7 @@ Partial Public NotInheritable Class DataEntryForm5
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ToggleGlyph(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleGlyph(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToggleCheckItem.CheckedChanged
         If ToggleCheckItem.Checked Then
             ToggleCheckItem.Glyph = ImageResources.GetBitmap0052()
         Else

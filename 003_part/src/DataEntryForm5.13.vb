@@ -53,7 +53,7 @@ Partial Public NotInheritable Class DataEntryForm5
     ''' The record is marked dirty even when the path is cleared or points nowhere. The preview is
     ''' then emptied.
     ''' </summary>
-    Private Sub OnFilePathChangedShowImage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFilePathChangedShowImage(ByVal sender As Object, ByVal e As EventArgs) Handles _textEdit9.EditValueChanged
 
         _isDirty = True
 

@@ -579,7 +579,7 @@ Partial Public Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub OpenPrintPreview(sender As Object, e As EventArgs)
+    Private Sub OpenPrintPreview(sender As Object, e As EventArgs) Handles PrintButton.ItemClick
         Try
             ' Only an id of exactly zero is refused here.
             If _currentId = 0 Then

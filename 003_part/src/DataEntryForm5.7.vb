@@ -236,7 +236,7 @@ Partial Public NotInheritable Class DataEntryForm5
     ''' Commits grid edits, saves the record, optionally publishes it, and then reloads the list
     ''' form.
     ''' </summary>
-    Private Sub SaveCurrentRecord(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SaveCurrentRecord(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifthBarButton.ItemClick
 
         Try
 
