@@ -149,7 +149,7 @@ Partial Public NotInheritable Class DataEntryForm5
         Catch
         End Try
     End Sub
-    Private Sub PreviewImageFile2(sender As Object, e As EventArgs)
+    Private Sub PreviewImageFile2(sender As Object, e As EventArgs) Handles _textEdit52.EditValueChanged
         _isDirty = True
         If File.Exists(_textEdit52.Text) = True Then
             ' Image.FromFile keeps the file open while the image is in use.

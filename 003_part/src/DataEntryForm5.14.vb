@@ -189,7 +189,7 @@ Partial Public Class DataEntryForm5
     ''' The flag is raised before the file check, so clearing or mistyping the path also counts as
     ''' an edit.
     ''' </summary>
-    Private Sub LoadPreviewImage(sender As Object, e As EventArgs)
+    Private Sub LoadPreviewImage(sender As Object, e As EventArgs) Handles FilePathBox.EditValueChanged
         _isDirty = True
         If File.Exists(FilePathBox.Text) Then
             ' Image.FromFile keeps the file open while the image lives, so the previewed file
