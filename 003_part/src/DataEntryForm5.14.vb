@@ -189,7 +189,7 @@ Partial Public Class DataEntryForm5
     ''' The flag is raised before the file check, so clearing or mistyping the path also counts as
     ''' an edit.
     ''' </summary>
-    Private Sub LoadPreviewImage(sender As Object, e As EventArgs)
+    Private Sub LoadPreviewImage(sender As Object, e As EventArgs) Handles FilePathBox.EditValueChanged
         _isDirty = True
         If File.Exists(FilePathBox.Text) Then
             ' Image.FromFile keeps the file open while the image lives, so the previewed file
@@ -579,7 +579,7 @@ Partial Public Class DataEntryForm5
         End Try
     End Sub
 
-    Private Sub OpenPrintPreview(sender As Object, e As EventArgs)
+    Private Sub OpenPrintPreview(sender As Object, e As EventArgs) Handles PrintButton.ItemClick
         Try
             ' Only an id of exactly zero is refused here.
             If _currentId = 0 Then
