@@ -628,8 +628,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(cosi))
     End Function
 
-    Friend Shared Function cosy() As Form
-        Return Plain(NameOf(cosy))
+    Friend Shared Function cosy() As BulkUpdateForm
+        Return CType(Instance(NameOf(cosy), Function() New BulkUpdateForm()), BulkUpdateForm)
     End Function
 
     Friend Shared Function cotd() As Form
