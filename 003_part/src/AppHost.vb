@@ -480,8 +480,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(PrimaryWindow))
     End Function
 
-    Friend Shared Function ReleaseNotesForm() As Form
-        Return Plain(NameOf(ReleaseNotesForm))
+    Friend Shared Function ReleaseNotesForm() As ActivationForm2
+        Return CType(Instance(NameOf(ReleaseNotesForm), Function() New ActivationForm2()), ActivationForm2)
     End Function
 
     Friend Shared Function ReportsWindow() As Form
