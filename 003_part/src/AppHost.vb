@@ -480,8 +480,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(PrimaryWindow))
     End Function
 
-    Friend Shared Function ReleaseNotesForm() As Form
-        Return Plain(NameOf(ReleaseNotesForm))
+    Friend Shared Function ReleaseNotesForm() As ActivationForm2
+        Return CType(Instance(NameOf(ReleaseNotesForm), Function() New ActivationForm2()), ActivationForm2)
     End Function
 
     Friend Shared Function ReportsWindow() As Form
@@ -568,8 +568,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coqn))
     End Function
 
-    Friend Shared Function coqp() As Form
-        Return Plain(NameOf(coqp))
+    Friend Shared Function coqp() As DataImportForm2
+        Return CType(Instance(NameOf(coqp), Function() New DataImportForm2()), DataImportForm2)
     End Function
 
     Friend Shared Function coqr() As Form
@@ -592,8 +592,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coqz))
     End Function
 
-    Friend Shared Function cori() As Form
-        Return Plain(NameOf(cori))
+    Friend Shared Function cori() As QuotientForm
+        Return CType(Instance(NameOf(cori), Function() New QuotientForm()), QuotientForm)
     End Function
 
     Friend Shared Function cork() As Form
@@ -628,8 +628,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(cosi))
     End Function
 
-    Friend Shared Function cosy() As Form
-        Return Plain(NameOf(cosy))
+    Friend Shared Function cosy() As BulkUpdateForm
+        Return CType(Instance(NameOf(cosy), Function() New BulkUpdateForm()), BulkUpdateForm)
     End Function
 
     Friend Shared Function cotd() As Form
@@ -680,8 +680,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(couh))
     End Function
 
-    Friend Shared Function cour() As Form
-        Return Plain(NameOf(cour))
+    Friend Shared Function cour() As TextReplaceForm
+        Return CType(Instance(NameOf(cour), Function() New TextReplaceForm()), TextReplaceForm)
     End Function
 
     Friend Shared Function cout() As Form
