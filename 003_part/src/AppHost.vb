@@ -568,8 +568,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coqn))
     End Function
 
-    Friend Shared Function coqp() As DataImportForm2
-        Return CType(Instance(NameOf(coqp), Function() New DataImportForm2()), DataImportForm2)
+    Friend Shared Function coqp() As Form
+        Return Plain(NameOf(coqp))
     End Function
 
     Friend Shared Function coqr() As Form
