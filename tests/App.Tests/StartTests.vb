@@ -24,6 +24,25 @@ Public Class StartTests
         End Try
     End Sub
 
+    ' A main-menu item whose accessor (AppHost.cour) names a form of the source opens that form, not
+    ' a plain window: TextReplaceForm, owned by the window, in the slot its Load fills.
+    <Fact>
+    Public Sub MenuItemOpensTheFormItsAccessorNames()
+        Dim settings = DataAccess.SettingsKey
+        DataAccess.SettingsKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("App.Tests.Start")
+        Try
+            Dim window As AppHost = AppHost.AppHost
+            FindItem(MainMenu(window).Items, "ShowFirstForm").PerformClick()
+            Dim opened = window.OwnedForms.OfType(Of TextReplaceForm)().Single()
+            Assert.Same(opened, ServiceRegistry.GetSlot116())
+            opened.Close()
+        Finally
+            DataAccess.SettingsKey.Close()
+            DataAccess.SettingsKey = settings
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("App.Tests.Start")
+        End Try
+    End Sub
+
     Private Shared Function MainMenu(parent As Control) As MenuStrip
         For Each child As Control In parent.Controls
             Dim menu = If(TryCast(child, MenuStrip), MainMenu(child))
