@@ -153,7 +153,7 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
 
     'Tạo Đánh STT Dựa theo Kết quả lọc
-    Private Sub DrawRowIndicatorNumber(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
+    Private Sub DrawRowIndicatorNumber(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles GridView_notepad_events.CustomDrawRowIndicator
         Dim view As GridView = CType(sender, GridView)
         ' Negative handles are group and special rows, so only data rows get numbers. Handles
         ' follow the filtered and sorted order, so the first visible row (handle 0) shows "1".
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class BarGridForm
 
     End Sub
 
-    Private Sub ToggleGridOption(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub ToggleGridOption(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ctvMultiSelect.CheckedChanged
         GridHelper.SetCustomizationVisible(GridView_notepad_events, ctvMultiSelect.Checked)
     End Sub
 
@@ -318,7 +318,7 @@ Partial Public NotInheritable Class BarGridForm
         lF.Show()
     End Sub
 
-    Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs) Handles TümünüSeçToolStripMenuItem.Click
         GridView_notepad_events.SelectAll()
     End Sub
 

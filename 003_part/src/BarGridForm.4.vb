@@ -302,7 +302,7 @@ Partial Public NotInheritable Class BarGridForm
 
     End Sub
 
-    Private Sub ResetEditValueOnChange(sender As Object, e As EventArgs)
+    Private Sub ResetEditValueOnChange(sender As Object, e As EventArgs) Handles EditValueItem.EditValueChanged
         ' An empty edit value becomes 0 before the grid reloads, so ShowGridData always gets a
         ' number.
         If EditValueItem.EditValue.ToString.Length = 0 Then
