@@ -53,7 +53,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' This gives a live preview of the skin. The skin is applied again on save from the same
     ''' editor value.
     ''' </summary>
-    Private Sub SetSkinFromEditor(sender As System.Object, e As System.EventArgs)
+    Private Sub SetSkinFromEditor(sender As System.Object, e As System.EventArgs) Handles SkinComboBox.EditValueChanged
         DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = CStr(SkinComboBox.EditValue)
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' keeps the rows, and Cancel acts the same as No. The other Delete-key handlers below follow
     ''' the same rule for their own grid.
     ''' </summary>
-    Private Sub ConfirmDeleteOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles HistoryGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class SettingsForm6
         End Try
     End Sub
 
-    Private Sub SyncEnabledState(sender As System.Object, e As System.EventArgs)
+    Private Sub SyncEnabledState(sender As System.Object, e As System.EventArgs) Handles _checkEdit3.CheckedChanged
         GetGroupBox3.Enabled = _checkEdit3.Checked
     End Sub
 
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' Windows authentication does not use these fields when building the connection string, so
     ''' they are disabled while it is checked.
     ''' </summary>
-    Private Sub SyncPairEnabledState(sender As System.Object, e As System.EventArgs)
+    Private Sub SyncPairEnabledState(sender As System.Object, e As System.EventArgs) Handles WindowsAuthCheck.CheckedChanged
         GetTextEdit7.Enabled = Not WindowsAuthCheck.Checked
         PasswordEdit.Enabled = Not WindowsAuthCheck.Checked
     End Sub
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class SettingsForm6
         End Try
     End Sub
 
-    Private Sub DeleteEntryOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DeleteEntryOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles _gridView1.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' <summary>
     ''' The two groups are always in opposite enabled states.
     ''' </summary>
-    Private Sub ToggleCustomFields(sender As System.Object, e As System.EventArgs)
+    Private Sub ToggleCustomFields(sender As System.Object, e As System.EventArgs) Handles GetCheck2.CheckedChanged
         Try
             GetGroup2.Enabled = Not GetCheck2.Checked
             GetGroup1.Enabled = GetCheck2.Checked
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' <summary>
     ''' The caption follows the check state, with both texts passed through translation.
     ''' </summary>
-    Private Sub UpdateCheckCaption(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateCheckCaption(sender As System.Object, e As System.EventArgs) Handles StatusCheck.CheckedChanged
         Try
             If StatusCheck.Checked Then
                 StatusCheck.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142426922))
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class SettingsForm6
 
     End Sub
 
-    Private Sub ConfirmDeleteRowOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteRowOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles GridLayout01.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -400,7 +400,7 @@ Partial Public NotInheritable Class SettingsForm6
         End If
     End Sub
 
-    Private Sub ConfirmDeleteItemsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteItemsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles FolderGridView1.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class SettingsForm6
         FolderTextBox.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), FolderTextBox.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
     End Sub
 
-    Private Sub UpdateActiveCaption(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateActiveCaption(sender As System.Object, e As System.EventArgs) Handles ActiveCheckBox.CheckedChanged
         If ActiveCheckBox.Checked Then
             ActiveCheckBox.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142427111))
         Else
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class SettingsForm6
         End Try
     End Sub
 
-    Private Sub DeleteSelectionOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DeleteSelectionOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles ItemsGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -450,7 +450,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' <summary>
     ''' A missing or empty path clears the preview instead of keeping a stale image.
     ''' </summary>
-    Private Sub UpdateImagePreview(sender As System.Object, e As System.EventArgs)
+    Private Sub UpdateImagePreview(sender As System.Object, e As System.EventArgs) Handles GetTextEdit172.TextChanged
         If File.Exists(GetTextEdit172.Text) Then
             _pictureEdit1.Image = Drawing.Image.FromFile(GetTextEdit172.Text)
         Else
@@ -462,7 +462,7 @@ Partial Public NotInheritable Class SettingsForm6
         NoteTextBox.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), NoteTextBox.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
     End Sub
 
-    Private Sub ConfirmDeleteRowsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteRowsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles PreviewGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class SettingsForm6
         End If
     End Sub
 
-    Private Sub ConfirmDeleteCellsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteCellsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles ExportGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -480,7 +480,7 @@ Partial Public NotInheritable Class SettingsForm6
         End If
     End Sub
 
-    Private Sub ConfirmDeleteFilesOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteFilesOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles LogGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -497,7 +497,7 @@ Partial Public NotInheritable Class SettingsForm6
         AliasTextBox.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144010948), AliasTextBox.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
     End Sub
 
-    Private Sub ConfirmDeleteLinksOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteLinksOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles FolderGridView3.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class SettingsForm6
         End If
     End Sub
 
-    Private Sub ConfirmDeleteTagsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ConfirmDeleteTagsOnKey(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles FolderGridView2.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer = DialogResult.Yes Then

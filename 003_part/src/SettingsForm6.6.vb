@@ -99,7 +99,7 @@ Partial Public NotInheritable Class SettingsForm6
 
     End Sub
 
-    Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles _tabControl1.SelectedPageChanged
         If _tabControl1.SelectedTabPage Is _tabPage2 Then
             ' The group is only hidden here, never shown again, so it stays hidden for the rest of
             ' this form's life.
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class SettingsForm6
     ''' Keys other than Delete are ignored. The confirmation defaults to No, and Yes deletes every
     ''' selected row. CType throws if the view is not a GridView.
     ''' </summary>
-    Private Sub OnGridDeleteKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnGridDeleteKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridLayout04.KeyDown
         If e.KeyCode = Keys.Delete Then
             With Me
                 If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Return
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class SettingsForm6
         End If
     End Sub
 
-    Private Sub OnListDeleteKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnListDeleteKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridLayout05.KeyDown
         If e.KeyCode = Keys.Delete Then
             With Me
                 If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Return
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class SettingsForm6
         End If
     End Sub
 
-    Private Sub OnTreeDeleteKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnTreeDeleteKey(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GridLayout03.KeyDown
         If e.KeyCode = Keys.Delete Then
             With Me
                 If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Return
