@@ -144,7 +144,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         End Try
     End Sub
 
-    Private Sub OnTreeNodeChecked(sender As Object, e As TreeViewEventArgs)
+    Private Sub OnTreeNodeChecked(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterCheck
         Try
             ' A check made in code, by the cascade below or by RefreshCheckedNodes syncing group
             ' boxes, raises this event with TreeViewAction.Unknown. Skipping those keeps the
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         OpenReportUrl(Nothing, Nothing)
     End Sub
 
-    Private Sub UpdateFirstSelectionCount(sender As Object, e As EventArgs)
+    Private Sub UpdateFirstSelectionCount(sender As Object, e As EventArgs) Handles FirstFilterCombo.EditValueChanged
         Try
             If FirstFilterCombo.EditValue = String.Empty Then
                 ' _selectedCount is shared by all five count handlers, so it only holds the count
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         End Try
     End Sub
 
-    Private Sub UpdateSecondSelectionCount(sender As Object, e As EventArgs)
+    Private Sub UpdateSecondSelectionCount(sender As Object, e As EventArgs) Handles SecondFilterCombo.EditValueChanged
         Try
             If SecondFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
@@ -281,7 +281,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         End Try
     End Sub
 
-    Private Sub UpdateThirdSelectionCount(sender As Object, e As EventArgs)
+    Private Sub UpdateThirdSelectionCount(sender As Object, e As EventArgs) Handles ThirdFilterCombo.EditValueChanged
         Try
             If ThirdFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
@@ -294,7 +294,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         End Try
     End Sub
 
-    Private Sub UpdateFourthSelectionCount(sender As Object, e As EventArgs)
+    Private Sub UpdateFourthSelectionCount(sender As Object, e As EventArgs) Handles FourthFilterCombo.EditValueChanged
         Try
             If FourthFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
@@ -334,7 +334,7 @@ Partial Public NotInheritable Class ReportFilterForm11
 
     End Sub
 
-    Private Sub UpdateFifthSelectionCount(sender As Object, e As EventArgs)
+    Private Sub UpdateFifthSelectionCount(sender As Object, e As EventArgs) Handles FifthFilterCombo.EditValueChanged
         Try
             If FifthFilterCombo.EditValue = String.Empty Then
                 _selectedCount = 0
@@ -347,7 +347,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         End Try
     End Sub
 
-    Private Sub GenerateOdigosCodes(sender As Object, e As ItemClickEventArgs)
+    Private Sub GenerateOdigosCodes(sender As Object, e As ItemClickEventArgs) Handles SaveButton.ItemClick
         Try
             ' A zero value shows a message and leaves the combo unchanged. Otherwise the combo's
             ' whole selection is replaced by the comma-joined list.
@@ -364,7 +364,7 @@ Partial Public NotInheritable Class ReportFilterForm11
     ''' This writes to the same second combo as the Odigos and Promiteftis handlers, so whichever
     ''' runs last sets the selection.
     ''' </summary>
-    Private Sub GeneratePelatisCodes(sender As Object, e As ItemClickEventArgs)
+    Private Sub GeneratePelatisCodes(sender As Object, e As ItemClickEventArgs) Handles PrintButton.ItemClick
         Try
             If _fiscalPeriod.EpagelmaPelatis = 0 Then
                 XtraMessageBox.Show("Θa τθ3kUv ο εrΥαZ9MeVOS (odigos) ΔεΝ εμzeTAZeΤΑ1 SτA skeParMENa στοiXeÎA", "ΠvoEιλoS", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -375,7 +375,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             GridHelper.ShowTimedAlert("Sύμvα ksk Sτθ°µ.Ρυεϊsï ο εrγxP4H:u7 τα4λyζêTAI : " + ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub GeneratePromiteftisCodes(sender As Object, e As ItemClickEventArgs)
+    Private Sub GeneratePromiteftisCodes(sender As Object, e As ItemClickEventArgs) Handles ClearButton.ItemClick
         Try
             If _fiscalPeriod.EpagelmaPromiteftis = 0 Then
                 XtraMessageBox.Show("Θa τθ3kUv ο εrΥαZ9MeVOS (odigos) ΔεΝ εμzeTAZeΤΑ1 SτA skeParMENa στοiXeÎA", "ΠvoEιλoS", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -409,7 +409,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         GridView1.OptionsView.ColumnAutoWidth = Not GridView1.OptionsView.ColumnAutoWidth
     End Sub
 
-    Private Sub OnLoadGridClick(sender As Object, e As EventArgs)
+    Private Sub OnLoadGridClick(sender As Object, e As EventArgs) Handles LoadButton.Click
         ' The button is disabled and the wait form shown before the query runs. Finally undoes
         ' both, even on the early Return for an empty result.
         LoadButton.Enabled = False
