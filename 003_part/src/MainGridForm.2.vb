@@ -169,7 +169,7 @@ Partial Public NotInheritable Class MainGridForm
         End Try
     End Sub
 
-    Private Sub ToggleFindPanel(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleFindPanel(sender As Object, e As ItemClickEventArgs) Handles ShowGridCheck.CheckedChanged
         If ShowGridCheck.Checked Then
             MainGridView.OptionsFind.AllowFindPanel = True
             MainGridView.OptionsFind.AlwaysVisible = True
@@ -180,11 +180,11 @@ Partial Public NotInheritable Class MainGridForm
             MainGridView.HideFindPanel()
         End If
     End Sub
-    Private Sub ToggleGroupPanel(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleGroupPanel(sender As Object, e As ItemClickEventArgs) Handles ToggleFilterCheck.CheckedChanged
         MainGridView.OptionsView.ShowGroupPanel = ToggleFilterCheck.Checked
 
     End Sub
-    Private Sub ToggleAutoFilterRow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleAutoFilterRow(sender As Object, e As ItemClickEventArgs) Handles ShowFooterCheck.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = ShowFooterCheck.Checked
     End Sub
     Private Sub PrintPreview(sender As Object, e As ItemClickEventArgs)
@@ -207,13 +207,13 @@ Partial Public NotInheritable Class MainGridForm
     ''' Row numbers are shown 1-based. Negative handles, such as group rows, keep their default
     ''' text.
     ''' </summary>
-    Private Sub DrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub DrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles MainGridView.CustomDrawRowIndicator
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
             e.Info.DisplayText = (e.RowHandle + 1).ToString()
         End If
     End Sub
 
-    Private Sub ToggleGridLines(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleGridLines(sender As Object, e As ItemClickEventArgs) Handles FooterCheck.CheckedChanged
         GridHelper.SetCustomizationVisible(MainGridView, FooterCheck.Checked)
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class MainGridForm
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
-    Private Sub ToggleMultiSelectMode(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleMultiSelectMode(sender As Object, e As ItemClickEventArgs) Handles FooterCheck.CheckedChanged
         If FooterCheck.Checked Then
             FooterCheck.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class MainGridForm
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
     End Sub
-    Private Sub ToggleMultiSelect(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleMultiSelect(sender As Object, e As ItemClickEventArgs) Handles LockCheck.CheckedChanged
         MainGridView.OptionsSelection.MultiSelect = LockCheck.Checked
 
     End Sub
@@ -284,7 +284,7 @@ Partial Public NotInheritable Class MainGridForm
         End Try
     End Sub
 
-    Private Sub ToggleColumnAutoWidth(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleColumnAutoWidth(sender As Object, e As ItemClickEventArgs) Handles ExtraCheck.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = ExtraCheck.Checked
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public NotInheritable Class MainGridForm
 
     End Sub
 
-    Private Sub ToggleFooter(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleFooter(sender As Object, e As ItemClickEventArgs) Handles PreviewCheck.CheckedChanged
         MainGridView.OptionsView.ShowFooter = PreviewCheck.Checked
     End Sub
 

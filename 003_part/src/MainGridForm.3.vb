@@ -56,7 +56,7 @@ Partial Public NotInheritable Class MainGridForm
         Catch : End Try
 
     End Sub
-    Private Sub NormalizeLookupValue(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub NormalizeLookupValue(ByVal sender As Object, ByVal e As EventArgs) Handles SearchEditItem.EditValueChanged
         ' EditValue must not be Nothing here. Empty text is turned into 0 before the grid reloads.
         If SearchEditItem.EditValue.ToString.Length = 0 Then SearchEditItem.EditValue = 0
         LoadGridData()

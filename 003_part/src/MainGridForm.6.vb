@@ -34,7 +34,7 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 #End Region
 
-    Private Sub ApplyRowColors(sender As Object, e As RowStyleEventArgs)
+    Private Sub ApplyRowColors(sender As Object, e As RowStyleEventArgs) Handles MainGridView.RowStyle
         Try
             Dim view = CType(sender, GridView)
             ' Negative handles are not data rows and keep the default style.
