@@ -356,7 +356,7 @@ Partial Public NotInheritable Class FilterForm
     ''' After a successful save the form counts as unmodified. The list reload and counter update
     ''' happen only when slot 111 holds a form.
     ''' </summary>
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifthBarButton.ItemClick
         Try
             If (SaveRecord()) Then
                 _isDirty = False

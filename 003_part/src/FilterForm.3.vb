@@ -127,7 +127,7 @@ Partial Public NotInheritable Class FilterForm
     ''' case. Only a form with no pending changes is cleared to a new record. No is the default
     ''' button.
     ''' </summary>
-    Private Sub StartNewRecord(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub StartNewRecord(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles SixthBarButton.ItemClick
         Try
             If _isDirty = True Then
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
@@ -415,7 +415,7 @@ Partial Public NotInheritable Class FilterForm
         End Try
     End Sub
 
-    Private Sub RefreshMenuOnShown(sender As Object, e As EventArgs)
+    Private Sub RefreshMenuOnShown(sender As Object, e As EventArgs) Handles Me.Shown
         ' The menu is built only when the list has no visible links, which stops a repeat Shown
         ' event from adding duplicates. And evaluates both operands, so HasNoVisibleLinks runs
         ' even when the id is 0.
@@ -529,7 +529,7 @@ Partial Public NotInheritable Class FilterForm
     ''' The key column is hidden and the popup is best-fitted each time this runs. The event is
     ''' never cancelled. Errors, such as a missing column, are ignored.
     ''' </summary>
-    Private Sub ConfigureLookupColumns(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub ConfigureLookupColumns(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles CustomerSearch.QueryPopUp
         Try
             CustomerSearch.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             CustomerSearch.Properties.BestFitMode = BestFitMode.BestFitResizePopup
@@ -538,7 +538,7 @@ Partial Public NotInheritable Class FilterForm
         End Try
     End Sub
 
-    Private Sub ConfigureSecondLookupColumns(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub ConfigureSecondLookupColumns(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ProductSearch.QueryPopUp
         Try
             ProductSearch.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             ProductSearch.Properties.BestFitMode = BestFitMode.BestFitResizePopup
