@@ -11,7 +11,7 @@ Partial Public NotInheritable Class GridEditorForm9
 
     'Vars
 
-    Private Sub ApplyColumnWidths(sender As Object, e As ItemClickEventArgs)
+    Private Sub ApplyColumnWidths(sender As Object, e As ItemClickEventArgs) Handles ShowPreviewItem.CheckedChanged
         Try
 
             If ShowPreviewItem.Checked Then
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class GridEditorForm9
 
     End Sub
 
-    Private Sub ToggleAutoFilterRow(sender As Object, e As ItemClickEventArgs)
+    Private Sub ToggleAutoFilterRow(sender As Object, e As ItemClickEventArgs) Handles ShowGridItem.CheckedChanged
         DataGridView.OptionsView.ShowAutoFilterRow = ShowGridItem.Checked
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class GridEditorForm9
 
     End Sub
 
-    Private Sub OnCellValueChanged(sender As Object, e As CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles DataGridView.CellValueChanged
 
         Try
 
@@ -307,13 +307,13 @@ Partial Public NotInheritable Class GridEditorForm9
     End Sub
 
     Private Sub OnInvalidRow(sender As Object,
-        e As InvalidRowExceptionEventArgs)
+        e As InvalidRowExceptionEventArgs) Handles DataGridView.InvalidRowException
 
         e.ExceptionMode = ExceptionMode.NoAction
 
     End Sub
 
-    Private Sub ValidateRows(ByVal sender As Object, ByVal e As ValidateRowEventArgs)
+    Private Sub ValidateRows(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles DataGridView.ValidateRow
 
         Try
 
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class GridEditorForm9
 
     End Sub
 
-    Private Sub OnDeletePressed(sender As Object, e As KeyEventArgs)
+    Private Sub OnDeletePressed(sender As Object, e As KeyEventArgs) Handles DataGridView.KeyDown
 
         If e.KeyCode = Keys.Delete Then
 

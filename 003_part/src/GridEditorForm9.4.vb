@@ -197,7 +197,7 @@ Partial Public NotInheritable Class GridEditorForm9
     End Sub
 
 #Region "Az eszköztár frissítése (Kijelölés változáskor)"
-    Private Sub UpdateSelectionCaption(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs)
+    Private Sub UpdateSelectionCaption(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles DataGridView.SelectionChanged
         If Me.DataGridView.SelectedRowsCount < 2 Then
             Me.StatusCountItem.Caption = String.Empty
         Else
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class GridEditorForm9
 #End Region
 
 #Region "Rendezés nélküli sorszámozás"
-    Private Sub DrawRowIndicatorNumber(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub DrawRowIndicatorNumber(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles DataGridView.CustomDrawRowIndicator
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
             e.Info.DisplayText = (e.RowHandle + 1).ToString
         End If

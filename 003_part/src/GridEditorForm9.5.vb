@@ -8,7 +8,7 @@ Partial Public NotInheritable Class GridEditorForm9
     ''' Only the listed columns get their search lookup set up when the editor opens; other editors
     ''' are left as they are.
     ''' </summary>
-    Private Sub HandleLookUpFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleLookUpFocus(ByVal sender As Object, ByVal e As EventArgs) Handles DataGridView.ShownEditor
         Try
             Dim view = TryCast(sender, GridView)
             If view Is Nothing Then Exit Sub
@@ -24,7 +24,7 @@ Partial Public NotInheritable Class GridEditorForm9
         End Try
     End Sub
 
-    Private Sub HandleInitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
+    Private Sub HandleInitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles DataGridView.InitNewRow
         Try
             DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns(CallerVerifier.GetString2(-1144374752)), False)
             DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns(CallerVerifier.GetString2(-1144141484)), 1)
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class GridEditorForm9
     ''' Checks run in priority order: selection first, then rows with any link column filled, then
     ''' the type column; rows matching none keep the default appearance.
     ''' </summary>
-    Private Sub HandleRowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs)
+    Private Sub HandleRowStyle(ByVal sender As Object, ByVal e As RowStyleEventArgs) Handles DataGridView.RowStyle
         Try
             ' Negative handles are not data rows, so they keep the default style.
             If e.RowHandle < 0 Then Exit Sub

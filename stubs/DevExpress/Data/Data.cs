@@ -27,6 +27,7 @@ namespace DevExpress.Data
     {
         public int ControllerRow { get; set; }
     }
+    public delegate void SelectionChangedEventHandler(object sender, SelectionChangedEventArgs e);
 }
 
 namespace DevExpress.Data.Filtering

@@ -61,7 +61,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public event CancelEventHandler ShowingEditor;
         public event CustomColumnDataEventHandler CustomUnboundColumnData;
         public event EventHandler EndSorting;
-        public event EventHandler SelectionChanged;
+        public event DevExpress.Data.SelectionChangedEventHandler SelectionChanged;
 
         // ---- binding ----
 
@@ -147,7 +147,8 @@ namespace DevExpress.XtraGrid.Views.Base
             table.RowValidating += OnTableRowValidating;
             table.UserDeletingRow += OnTableUserDeletingRow;
             table.DataError += (s, e) => { e.ThrowException = false; };
-            table.SelectionChanged += (s, e) => { if (SelectionChanged != null) SelectionChanged(this, EventArgs.Empty); };
+            // The table reports the whole selection at once, so no single row is named.
+            table.SelectionChanged += (s, e) => { if (SelectionChanged != null) SelectionChanged(this, new DevExpress.Data.SelectionChangedEventArgs { ControllerRow = GridControl.InvalidRowHandle }); };
             table.ColumnHeaderMouseClick += (s, e) => { if (EndSorting != null) EndSorting(this, EventArgs.Empty); };
             table.KeyDown += (s, e) => RaiseKeyDown(e);
             table.KeyUp += (s, e) => RaiseKeyUp(e);
