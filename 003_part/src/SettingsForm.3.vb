@@ -43,7 +43,7 @@ Partial Public NotInheritable Class SettingsForm
     Friend WithEvents KeepAliveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ShowTipsCheck As DevExpress.XtraEditors.CheckEdit
 
-    Private Sub OnCloseItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnCloseItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles _barButtonClose.ItemClick
         Close()
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class SettingsForm
         End Try
     End Sub
 
-    Private Sub OnSaveItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnSaveItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Try
             ' SaveSettings catches and reports its own exceptions. Because of that, the notice
             ' below is shown whether or not every value was written.

@@ -135,7 +135,7 @@ Partial Public NotInheritable Class SettingsForm
     ''' Fills three fields from queries keyed on the ThemeLookUp value. It uses _connectionString,
     ''' which is set only in EncryptPassphrase, so that handler has to run first.
     ''' </summary>
-    Private Sub UpdateEncryptedFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateEncryptedFields(ByVal sender As Object, ByVal e As EventArgs) Handles ThemeLookUp.EditValueChanged
         Try
             If GridHelper.ValidateLookUpEdit(ThemeLookUp(), String.Empty, False, False) Then
                 ' The lookup value is appended to the query text.
@@ -290,9 +290,8 @@ Partial Public NotInheritable Class SettingsForm
         PasswordEdit().Text = AppHelper.BrowseForFolderUntilValid(PasswordEdit().Text)
     End Sub
 
-    Private Sub ToggleEnabledState(ByVal sender As Object, ByVal e As EventArgs)
-        ' Checking ShowTipsCheck disables PasswordEdit. This runs only when the handler fires, not
-        ' after LoadSettings sets the check.
+    Private Sub ToggleEnabledState(ByVal sender As Object, ByVal e As EventArgs) Handles ShowTipsCheck.CheckedChanged
+        ' Checking ShowTipsCheck disables PasswordEdit.
         PasswordEdit().Enabled = Not ShowTipsCheck().Checked
     End Sub
 End Class
