@@ -206,7 +206,7 @@ Partial Public NotInheritable Class AccountForm
 
     End Sub
 
-    Private Sub OnModeCheckedChanged(aa As Object, Aw As EventArgs)
+    Private Sub OnModeCheckedChanged(aa As Object, Aw As EventArgs) Handles EnableCheck.CheckedChanged
         If EnableCheck.Checked Then
             RunAllocation()
         Else
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class AccountForm
 
 #Region "Connection"
 
-    Private Sub OnConnectionChanged(aa As Object, Aw As EventArgs)
+    Private Sub OnConnectionChanged(aa As Object, Aw As EventArgs) Handles NameTextBox.TextChanged
         Try
             _connectionString = DataAccess.ParseConnectionParts(NameTextBox.Text, CallerVerifier.GetString2(-1144028248))
             LoadLookups()
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class AccountForm
 
 #Region "Download"
 
-    Private Sub OnSaveClicked(aa As Object, Aw As EventArgs)
+    Private Sub OnSaveClicked(aa As Object, Aw As EventArgs) Handles PrintButton.Click
         Try
             If _filePath2 = String.Empty Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142143466)) & CallerVerifier.GetString2(-1144108132) & TranslationModule.Translate(CallerVerifier.GetString2(-1142143053)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -295,14 +295,14 @@ Partial Public NotInheritable Class AccountForm
 
     End Sub
 
-    Private Sub OnSourceCodeChanged(aa As Object, Aw As EventArgs)
+    Private Sub OnSourceCodeChanged(aa As Object, Aw As EventArgs) Handles FilterTextBox.TextChanged
         Try
             _filePath2 = DataAccess.ParseConnectionParts(FilterTextBox.Text, CallerVerifier.GetString2(-1144028248))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OnTargetCodeChanged(aa As Object, Aw As EventArgs)
+    Private Sub OnTargetCodeChanged(aa As Object, Aw As EventArgs) Handles SearchTextBox.TextChanged
         Try
             _accessCode = DataAccess.ParseConnectionParts(SearchTextBox.Text, CallerVerifier.GetString2(-1144028248))
         Catch ex As Exception
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class AccountForm
         WaitPanel.Visible = False
     End Sub
 
-    Private Sub OnCheckTextRefresh(aa As Object, Aw As EventArgs)
+    Private Sub OnCheckTextRefresh(aa As Object, Aw As EventArgs) Handles ShowHiddenCheck.CheckedChanged
         Try
             If ShowHiddenCheck.Checked Then
                 ShowHiddenCheck.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142504760))

@@ -4,7 +4,7 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class AccountForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnSubmitClick(sender As Object, e As EventArgs)
+    Private Sub OnSubmitClick(sender As Object, e As EventArgs) Handles CloseButton.Click
         Try
             ' Each check stops at its first failure with a single message, so the user sees one
             ' reason at a time. The access code is checked before the flag lookups because those
@@ -262,7 +262,7 @@ Partial Public NotInheritable Class AccountForm
         End Try
     End Sub
 
-    Private Sub OnUploadClick(sender As Object, e As EventArgs)
+    Private Sub OnUploadClick(sender As Object, e As EventArgs) Handles FilterButton.Click
         Try
             If DataAccess.IsFlagOneSet(_accessCode) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142512172)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -322,7 +322,7 @@ Partial Public NotInheritable Class AccountForm
         GenerateUniqueCodes()
     End Sub
 
-    Private Sub OnSyncFilesClick(sender As Object, e As EventArgs)
+    Private Sub OnSyncFilesClick(sender As Object, e As EventArgs) Handles SyncFilesButton.Click
         Try
             If DataAccess.IsFlagOneSet(_accessCode) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142512172)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AccountForm
         End Try
     End Sub
 
-    Private Sub OnSyncWithOptionsClick(sender As Object, e As EventArgs)
+    Private Sub OnSyncWithOptionsClick(sender As Object, e As EventArgs) Handles SyncWithOptionsButton.Click
         Try
             If DataAccess.IsFlagOneSet(_accessCode) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142512172)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -395,7 +395,7 @@ Partial Public NotInheritable Class AccountForm
         End Try
     End Sub
 
-    Private Sub OnShowLocalFilesClick(sender As Object, e As EventArgs)
+    Private Sub OnShowLocalFilesClick(sender As Object, e As EventArgs) Handles ShowLocalFilesButton.Click
         Try
             ' Unlike the other actions, this one skips the flag checks. Instead it requires a
             ' nonzero period and a working connection on _filePath2.
@@ -430,7 +430,7 @@ Partial Public NotInheritable Class AccountForm
         End Try
     End Sub
 
-    Private Sub OnDownloadClick(sender As Object, e As EventArgs)
+    Private Sub OnDownloadClick(sender As Object, e As EventArgs) Handles DownloadButton.Click
         Try
             If DataAccess.IsFlagOneSet(_accessCode) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142512172)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
