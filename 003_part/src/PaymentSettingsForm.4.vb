@@ -33,7 +33,7 @@ Partial Public NotInheritable Class PaymentSettingsForm
         End Try
     End Sub
 
-    Private Async Sub SaveSettings(sender As Object, Args As EventArgs)
+    Private Async Sub SaveSettings(sender As Object, Args As EventArgs) Handles SimpleButton2.Click
         Try
             SimpleButton2.Enabled = False
             TextEdit1.Text = Await PaymentGateway2.ReadCodeAsync()
