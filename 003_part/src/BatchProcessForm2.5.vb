@@ -14,7 +14,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     ''' The Delete key goes through HandleSaveClick, so it gets the same confirmation prompt, the
     ''' same error alert and the same refresh of the selected key as the delete button.
     ''' </summary>
-    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandleKeyDown(sender As Object, e As KeyEventArgs) Handles DetailGridView.KeyDown
         Try
             If (e.KeyCode = Keys.Delete) Then HandleSaveClick(Nothing, Nothing)
         Catch ex As Exception
@@ -54,7 +54,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     ''' This matches on the column Name, not FieldName, so renaming a grid column in the designer
     ''' stops its case from firing.
     ''' </summary>
-    Private Sub HandleCellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub HandleCellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles DetailGridView.CellValueChanged
         Try
 
             Select Case e.Column.Name
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class BatchProcessForm2
         End Try
     End Sub
 
-    Private Sub HandleInvalidRowException(sender As Object, e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs)
+    Private Sub HandleInvalidRowException(sender As Object, e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles DetailGridView.InvalidRowException
         Try
             ' NoAction suppresses the grid's built-in error dialog, so the column errors set in
             ' ValidateRow are the only feedback shown.
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class BatchProcessForm2
         End Try
     End Function
 
-    Private Sub HandleInitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
+    Private Sub HandleInitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles DetailGridView.InitNewRow
         Try
 
             ' During InitNewRow the focused handle is the new row, and that row is not counted in
@@ -211,11 +211,11 @@ Partial Public NotInheritable Class BatchProcessForm2
         _hasChanges = True
     End Sub
 
-    Private Sub HandleFocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub HandleFocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles DetailGridView.FocusedRowChanged
         UpdateSelectedKey()
     End Sub
 
-    Private Sub EnsureDefaultText(sender As Object, e As EventArgs)
+    Private Sub EnsureDefaultText(sender As Object, e As EventArgs) Handles ValueTextBox.Leave
         ' Blank or whitespace-only text is replaced, so the box is never left empty after leaving
         ' it.
         If (ValueTextBox.Text.Trim.Length = 0) Then ValueTextBox.Text = CallerVerifier.GetString2(-1144099316)
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class BatchProcessForm2
 
 #Region " 20220831Method Focus Material combo to delete "
 
-    Private Sub ConfigureLookUpEditor(sender As Object, e As EventArgs)
+    Private Sub ConfigureLookUpEditor(sender As Object, e As EventArgs) Handles DetailGridView.ShownEditor
         Try
 
             Dim ax As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -369,7 +369,7 @@ Partial Public NotInheritable Class BatchProcessForm2
 
 #Region "20220916BEF201 New Input Validating "
 
-    Private Sub ValidateEditorValue(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+    Private Sub ValidateEditorValue(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles DetailGridView.ValidatingEditor
         Try
             Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
@@ -404,7 +404,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     ''' Each check can set e.Valid to False and none sets it back, so errors from several checks add
     ''' up on the same row.
     ''' </summary>
-    Private Sub ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+    Private Sub ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles DetailGridView.ValidateRow
         Try
             Dim gv As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 

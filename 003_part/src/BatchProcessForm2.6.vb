@@ -113,7 +113,7 @@ Partial Public NotInheritable Class BatchProcessForm2
     End Sub
 
 
-    Private Sub SetupLookUpColumns(sender As Object, e As CancelEventArgs)
+    Private Sub SetupLookUpColumns(sender As Object, e As CancelEventArgs) Handles ItemSearchLookUp.QueryPopUp
         Try
             ' Errors while building the lookup columns are swallowed, and the popup is not
             ' cancelled, so it still opens.
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class BatchProcessForm2
         End Try
     End Sub
 
-    Private Sub OpenNewEntryForm(sender As Object, e As ItemClickEventArgs)
+    Private Sub OpenNewEntryForm(sender As Object, e As ItemClickEventArgs) Handles GetExcelBarItem.ItemClick
         Try
             ' With no record loaded, the user is warned and nothing opens. The Return is inside
             ' the Try, so the Finally still runs.
