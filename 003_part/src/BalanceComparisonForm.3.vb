@@ -43,7 +43,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
     ''' The button stays disabled while the grids reload, and Finally turns it back on even after a
     ''' failure.
     ''' </summary>
-    Private Sub OnRefreshClick(aa As Object, [as] As EventArgs)
+    Private Sub OnRefreshClick(aa As Object, [as] As EventArgs) Handles FirstButton.Click
         Try
             FirstButton.Enabled = False
             ' The loaders read their ids from this record, so it is refreshed before every reload.

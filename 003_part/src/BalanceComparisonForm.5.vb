@@ -252,7 +252,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
         End Try
     End Sub
 
-    Private Sub UpdateInputState(sender As Object, e As EventArgs)
+    Private Sub UpdateInputState(sender As Object, e As EventArgs) Handles StatusLookUp.EditValueChanged
         Try
             ' Every input is disabled first, so exactly one mode's inputs end up enabled. Any
             ' value other than 1 or 2 enables the date pair.
