@@ -106,11 +106,11 @@ Partial Public NotInheritable Class BatchFilterForm
         End Try
     End Sub
 
-    Private Sub RefreshPrimaryDateLabel(sender As Object, e As EventArgs)
+    Private Sub RefreshPrimaryDateLabel(sender As Object, e As EventArgs) Handles DateEdit1.EditValueChanged
         InfoLabel6.Text = AppHelper.GetGreekWeekdayName(DateEdit1.DateTime)
     End Sub
 
-    Private Sub RefreshSecondaryDateLabel(sender As Object, e As EventArgs)
+    Private Sub RefreshSecondaryDateLabel(sender As Object, e As EventArgs) Handles DateEdit2.EditValueChanged
         InfoLabel7.Text = AppHelper.GetGreekWeekdayName(DateEdit2.DateTime)
     End Sub
 
@@ -188,13 +188,13 @@ Partial Public NotInheritable Class BatchFilterForm
         Return CStr(value).Replace("'", "''")
     End Function
 
-    Private Sub SyncEndDateFromStart(sender As Object, e As EventArgs)
+    Private Sub SyncEndDateFromStart(sender As Object, e As EventArgs) Handles DateEdit1.EditValueChanged
         ' Copies the first date into the second, so the range covers a single day until the second
         ' date is changed.
         DateEdit2.DateTime = DateEdit1.DateTime
     End Sub
 
-    Private Sub ShowDetailReportTwo(sender As Object, e As EventArgs)
+    Private Sub ShowDetailReportTwo(sender As Object, e As EventArgs) Handles ActionButton21.Click
 
         Try
             ' Disabled while the report is built so a second click cannot start another build.
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class BatchFilterForm
 
     End Sub
 
-    Private Sub ShowDetailReportThree(sender As Object, e As EventArgs)
+    Private Sub ShowDetailReportThree(sender As Object, e As EventArgs) Handles ActionButton23.Click
 
         Try
             ActionButton23.Enabled = False
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class BatchFilterForm
 
     End Sub
 
-    Private Sub ShowDetailReportOne(sender As Object, e As EventArgs)
+    Private Sub ShowDetailReportOne(sender As Object, e As EventArgs) Handles ActionButton22.Click
         Try
             ActionButton22.Enabled = False
 
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class BatchFilterForm
         DateEdit4.DateTime = DateEdit4.DateTime.Date.AddDays(1).Date
     End Sub
 
-    Private Sub SyncStartDateFromEnd(sender As Object, e As EventArgs)
+    Private Sub SyncStartDateFromEnd(sender As Object, e As EventArgs) Handles DateEdit3.EditValueChanged
         ' Copies the end date into the start, so the range covers one day until the start is
         ' changed.
         DateEdit4.DateTime = DateEdit3.DateTime
@@ -334,15 +334,15 @@ Partial Public NotInheritable Class BatchFilterForm
         AppHelper.OpenEditorForm(Nothing, DateEdit4.Text, False, Nothing, True, True, 0, False, DateEdit4)
     End Sub
 
-    Private Sub RefreshEndDateLabel(sender As Object, e As EventArgs)
+    Private Sub RefreshEndDateLabel(sender As Object, e As EventArgs) Handles DateEdit3.EditValueChanged
         InfoLabel9.Text = AppHelper.GetGreekWeekdayName(DateEdit3.DateTime)
     End Sub
 
-    Private Sub RefreshStartDateLabel(sender As Object, e As EventArgs)
+    Private Sub RefreshStartDateLabel(sender As Object, e As EventArgs) Handles DateEdit4.EditValueChanged
         InfoLabel8.Text = AppHelper.GetGreekWeekdayName(DateEdit4.DateTime)
     End Sub
 
-    Private Sub UpdateCheckBoxText(sender As Object, e As EventArgs)
+    Private Sub UpdateCheckBoxText(sender As Object, e As EventArgs) Handles OptionCheck3.CheckedChanged
         ' IIf evaluates both captions before choosing one, based on the current tick state.
         OptionCheck3.Text = CStr(IIf(OptionCheck3.Checked, CallerVerifier.GetString2(-1143544764), CallerVerifier.GetString2(-1143546527)))
     End Sub
