@@ -216,8 +216,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetFifthWindow))
     End Function
 
-    Friend Shared Function GetFilterForm() As Form
-        Return Plain(NameOf(GetFilterForm))
+    Friend Shared Function GetFilterForm() As Component40
+        Return CType(Instance(NameOf(GetFilterForm), Function() New Component40()), Component40)
     End Function
 
     Friend Shared Function GetFirstForm() As Form
@@ -252,8 +252,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetFourthWindow))
     End Function
 
-    Friend Shared Function GetInstance() As Form
-        Return Plain(NameOf(GetInstance))
+    Friend Shared Function GetInstance() As DataViewerForm
+        Return CType(Instance(NameOf(GetInstance), Function() New DataViewerForm()), DataViewerForm)
     End Function
 
     Friend Shared Function GetMainWindow() As Form
@@ -284,8 +284,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetQuinaryWindow))
     End Function
 
-    Friend Shared Function GetRecordForm() As Form
-        Return Plain(NameOf(GetRecordForm))
+    Friend Shared Function GetRecordForm() As GridDataForm3
+        Return CType(Instance(NameOf(GetRecordForm), Function() New GridDataForm3()), GridDataForm3)
     End Function
 
     Friend Shared Function GetReportForm() As Form
@@ -356,8 +356,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetTwelfthWindow))
     End Function
 
-    Friend Shared Function GetViewerForm() As Form
-        Return Plain(NameOf(GetViewerForm))
+    Friend Shared Function GetViewerForm() As PricingForm
+        Return CType(Instance(NameOf(GetViewerForm), Function() New PricingForm()), PricingForm)
     End Function
 
     Friend Shared Function GetWindowOne() As Form
