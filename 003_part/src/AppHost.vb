@@ -160,8 +160,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(CrmForm))
     End Function
 
-    Friend Shared Function CurrentChildForm() As Form
-        Return Plain(NameOf(CurrentChildForm))
+    Friend Shared Function CurrentChildForm() As SettingsForm
+        Return My.Forms.SettingsForm
     End Function
 
     Friend Shared Function FirstRegisteredForm() As Form
@@ -192,8 +192,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetConfigDialog))
     End Function
 
-    Friend Shared Function GetConnectionForm() As Form
-        Return Plain(NameOf(GetConnectionForm))
+    Friend Shared Function GetConnectionForm() As SettingsForm
+        Return My.Forms.SettingsForm
     End Function
 
     Friend Shared Function GetContactForm() As Form
