@@ -197,7 +197,7 @@ Partial Public NotInheritable Class AppHost
     End Function
 
     Friend Shared Function GetContactForm() As Form
-        Return Plain(NameOf(GetContactForm))
+        Return AboutForm()
     End Function
 
     Friend Shared Function GetDefaultWindow() As Form
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class AppHost
     End Function
 
     Friend Shared Function GetReportForm() As Form
-        Return Plain(NameOf(GetReportForm))
+        Return AboutForm()
     End Function
 
     Friend Shared Function GetResultForm() As Form
