@@ -220,8 +220,8 @@ Partial Public NotInheritable Class AppHost
         Return CType(Instance(NameOf(GetFilterForm), Function() New Component40()), Component40)
     End Function
 
-    Friend Shared Function GetFirstForm() As Form
-        Return Plain(NameOf(GetFirstForm))
+    Friend Shared Function GetFirstForm() As ExportForm8
+        Return CType(Instance(NameOf(GetFirstForm), Function() New ExportForm8()), ExportForm8)
     End Function
 
     Friend Shared Function GetFirstReportForm() As Form
@@ -300,8 +300,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetResultsForm))
     End Function
 
-    Friend Shared Function GetSecondForm() As Form
-        Return Plain(NameOf(GetSecondForm))
+    Friend Shared Function GetSecondForm() As SelectionDialog
+        Return CType(Instance(NameOf(GetSecondForm), Function() New SelectionDialog()), SelectionDialog)
     End Function
 
     Friend Shared Function GetSecondReportForm() As Form
