@@ -256,8 +256,8 @@ Partial Public NotInheritable Class AppHost
         Return CType(Instance(NameOf(GetInstance), Function() New DataViewerForm()), DataViewerForm)
     End Function
 
-    Friend Shared Function GetMainWindow() As Form
-        Return Plain(NameOf(GetMainWindow))
+    Friend Shared Function GetMainWindow() As MainForm12
+        Return CType(Instance(NameOf(GetMainWindow), Function() New MainForm12()), MainForm12)
     End Function
 
     Friend Shared Function GetNinthWindow() As Form
