@@ -324,8 +324,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetSeventhWindow))
     End Function
 
-    Friend Shared Function GetSharedForm() As Form
-        Return Plain(NameOf(GetSharedForm))
+    Friend Shared Function GetSharedForm() As AssignmentDialog
+        Return CType(Instance(NameOf(GetSharedForm), Function() New AssignmentDialog()), AssignmentDialog)
     End Function
 
     Friend Shared Function GetSixthWindow() As Form
