@@ -160,8 +160,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(CrmForm))
     End Function
 
-    Friend Shared Function CurrentChildForm() As Form
-        Return Plain(NameOf(CurrentChildForm))
+    Friend Shared Function CurrentChildForm() As SettingsForm
+        Return My.Forms.SettingsForm
     End Function
 
     Friend Shared Function FirstRegisteredForm() As Form
@@ -192,12 +192,12 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetConfigDialog))
     End Function
 
-    Friend Shared Function GetConnectionForm() As Form
-        Return Plain(NameOf(GetConnectionForm))
+    Friend Shared Function GetConnectionForm() As SettingsForm
+        Return My.Forms.SettingsForm
     End Function
 
     Friend Shared Function GetContactForm() As Form
-        Return Plain(NameOf(GetContactForm))
+        Return AboutForm()
     End Function
 
     Friend Shared Function GetDefaultWindow() As Form
@@ -216,12 +216,12 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetFifthWindow))
     End Function
 
-    Friend Shared Function GetFilterForm() As Form
-        Return Plain(NameOf(GetFilterForm))
+    Friend Shared Function GetFilterForm() As Component40
+        Return CType(Instance(NameOf(GetFilterForm), Function() New Component40()), Component40)
     End Function
 
-    Friend Shared Function GetFirstForm() As Form
-        Return Plain(NameOf(GetFirstForm))
+    Friend Shared Function GetFirstForm() As ExportForm8
+        Return CType(Instance(NameOf(GetFirstForm), Function() New ExportForm8()), ExportForm8)
     End Function
 
     Friend Shared Function GetFirstReportForm() As Form
@@ -252,12 +252,12 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetFourthWindow))
     End Function
 
-    Friend Shared Function GetInstance() As Form
-        Return Plain(NameOf(GetInstance))
+    Friend Shared Function GetInstance() As DataViewerForm
+        Return CType(Instance(NameOf(GetInstance), Function() New DataViewerForm()), DataViewerForm)
     End Function
 
-    Friend Shared Function GetMainWindow() As Form
-        Return Plain(NameOf(GetMainWindow))
+    Friend Shared Function GetMainWindow() As MainForm12
+        Return CType(Instance(NameOf(GetMainWindow), Function() New MainForm12()), MainForm12)
     End Function
 
     Friend Shared Function GetNinthWindow() As Form
@@ -284,12 +284,12 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetQuinaryWindow))
     End Function
 
-    Friend Shared Function GetRecordForm() As Form
-        Return Plain(NameOf(GetRecordForm))
+    Friend Shared Function GetRecordForm() As GridDataForm3
+        Return CType(Instance(NameOf(GetRecordForm), Function() New GridDataForm3()), GridDataForm3)
     End Function
 
     Friend Shared Function GetReportForm() As Form
-        Return Plain(NameOf(GetReportForm))
+        Return AboutForm()
     End Function
 
     Friend Shared Function GetResultForm() As Form
@@ -300,8 +300,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetResultsForm))
     End Function
 
-    Friend Shared Function GetSecondForm() As Form
-        Return Plain(NameOf(GetSecondForm))
+    Friend Shared Function GetSecondForm() As SelectionDialog
+        Return CType(Instance(NameOf(GetSecondForm), Function() New SelectionDialog()), SelectionDialog)
     End Function
 
     Friend Shared Function GetSecondReportForm() As Form
@@ -324,8 +324,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetSeventhWindow))
     End Function
 
-    Friend Shared Function GetSharedForm() As Form
-        Return Plain(NameOf(GetSharedForm))
+    Friend Shared Function GetSharedForm() As AssignmentDialog
+        Return CType(Instance(NameOf(GetSharedForm), Function() New AssignmentDialog()), AssignmentDialog)
     End Function
 
     Friend Shared Function GetSixthWindow() As Form
@@ -356,8 +356,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(GetTwelfthWindow))
     End Function
 
-    Friend Shared Function GetViewerForm() As Form
-        Return Plain(NameOf(GetViewerForm))
+    Friend Shared Function GetViewerForm() As PricingForm
+        Return CType(Instance(NameOf(GetViewerForm), Function() New PricingForm()), PricingForm)
     End Function
 
     Friend Shared Function GetWindowOne() As Form
