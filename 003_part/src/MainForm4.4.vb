@@ -200,7 +200,7 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub ShowAuxiliaryWindow(sender As Object, e As EventArgs)
         ' Passing Me makes this form the owner of the shared default instance.
-        Frm_ListIncomingBank.Show(Me)
+        BatchSelectForm.Show(Me)
     End Sub
 
     Private Sub OnItemEditorClicked(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
