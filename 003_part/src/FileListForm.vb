@@ -250,8 +250,8 @@ Public Class FileListForm
     End Sub
     Private Sub ViewMenuItem_Click(sender As Object, e As EventArgs) Handles ViewMenuItem.Click
         Try
-            Dim infoForm As New FolderInfoForm(GetSelectedFolderName())
-            ' As an owned form, the info window closes along with this one; Show keeps it
+            Dim infoForm As New RecordEditorForm()
+            ' As an owned form, the window closes along with this one; Show keeps it
             ' modeless.
             Me.AddOwnedForm(infoForm)
             infoForm.Show()
