@@ -567,7 +567,7 @@ Public NotInheritable Class BackupForm2
         End If
     End Sub
     Private Sub ShowHistoryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowHistoryButton.Click
-        My.Forms.InstanceSelectorForm.Show(Me)
+        My.Forms.ServerSelectionForm.Show(Me)
     End Sub
     Private Sub MachineNameButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MachineNameButton.Click
         ' The button is disabled while the machine name is read, so repeated clicks cannot
