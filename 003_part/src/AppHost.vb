@@ -94,8 +94,8 @@ Partial Public NotInheritable Class AppHost
         Return My.Forms.AboutForm2
     End Function
 
-    Friend Shared Function DetailForm() As DetailForm
-        Return CType(Instance(NameOf(DetailForm), Function() New DetailForm()), DetailForm)
+    Friend Shared Function DetailForm() As AllocationForm3
+        Return CType(Instance(NameOf(DetailForm), Function() New AllocationForm3()), AllocationForm3)
     End Function
 
     ' These open under the same ActivateOwnedForm key as the settings window.

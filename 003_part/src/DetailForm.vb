@@ -1,5 +1,5 @@
 ''' <summary>
-''' The details of one record, opened from EntryEditorForm3 (and reached as AppHost.AppHost.DetailForm). Its code is not in the source: this is the plainest form its callers need.
+''' The details of one record, opened from EntryEditorForm3. Its code is not in the source: this is the plainest form its callers need.
 ''' </summary>
 Public NotInheritable Class DetailForm
     Inherits DevExpress.XtraEditors.XtraForm
