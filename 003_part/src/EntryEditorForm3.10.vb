@@ -45,7 +45,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
 
-    Private Sub HighlightIfZeroOne(sender As Object, e As EventArgs)
+    Private Sub HighlightIfZeroOne(sender As Object, e As EventArgs) Handles TextEdit33.EditValueChanged
 
         If TextEdit33.EditValue = 0 Then
             TextEdit33.ForeColor = Color.Red
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotal()
     End Sub
 
-    Private Sub HighlightIfZeroTwo(sender As Object, e As EventArgs)
+    Private Sub HighlightIfZeroTwo(sender As Object, e As EventArgs) Handles CodeEdit.EditValueChanged
 
         If CodeEdit.EditValue = 0 Then
             CodeEdit.ForeColor = Color.Red
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotal()
     End Sub
 
-    Private Sub HighlightIfZeroThree(sender As Object, e As EventArgs)
+    Private Sub HighlightIfZeroThree(sender As Object, e As EventArgs) Handles ThirdAmountEdit.EditValueChanged
         If ThirdAmountEdit.EditValue = 0 Then
             ThirdAmountEdit.ForeColor = Color.Red
         Else

@@ -403,7 +403,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         ComputeLookupKey(LookUpEdit02, LookUpEdit01, InputTextBox05)
     End Sub
 
-    Private Sub RecalcRowFromFirstEdit(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromFirstEdit(sender As Object, e As EventArgs) Handles FirstLineEdit.EditValueChanged
         RecalcRowFromEdit(FirstLineEdit)
     End Sub
 
@@ -432,39 +432,39 @@ Partial Public NotInheritable Class EntryEditorForm3
         End Try
     End Sub
 
-    Private Sub RecalcRowFromEdit01(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit01(sender As Object, e As EventArgs) Handles TextEdit27.EditValueChanged
         RecalcRowFromEdit(TextEdit27)
     End Sub
 
-    Private Sub RecalcRowFromEdit02(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit02(sender As Object, e As EventArgs) Handles TextEdit29.EditValueChanged
         RecalcRowFromEdit(TextEdit29)
     End Sub
 
-    Private Sub RecalcRowFromEdit03(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit03(sender As Object, e As EventArgs) Handles TextEdit25.EditValueChanged
         RecalcRowFromEdit(TextEdit25)
     End Sub
 
-    Private Sub RecalcRowFromEdit04(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit04(sender As Object, e As EventArgs) Handles TextEdit23.EditValueChanged
         RecalcRowFromEdit(TextEdit23)
     End Sub
 
-    Private Sub RecalcRowFromEdit05(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit05(sender As Object, e As EventArgs) Handles TextEdit21.EditValueChanged
         RecalcRowFromEdit(TextEdit21)
     End Sub
 
-    Private Sub RecalcRowFromEdit06(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit06(sender As Object, e As EventArgs) Handles TextEdit19.EditValueChanged
         RecalcRowFromEdit(TextEdit19)
     End Sub
 
-    Private Sub RecalcRowFromEdit07(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit07(sender As Object, e As EventArgs) Handles TextEdit17.EditValueChanged
         RecalcRowFromEdit(TextEdit17)
     End Sub
 
-    Private Sub RecalcRowFromEdit08(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit08(sender As Object, e As EventArgs) Handles TextEdit15.EditValueChanged
         RecalcRowFromEdit(TextEdit15)
     End Sub
 
-    Private Sub RecalcRowFromEdit09(sender As Object, e As EventArgs)
+    Private Sub RecalcRowFromEdit09(sender As Object, e As EventArgs) Handles TextEdit13.EditValueChanged
         RecalcRowFromEdit(TextEdit13)
     End Sub
 

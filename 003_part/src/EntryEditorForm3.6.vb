@@ -248,7 +248,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' When the channel changes, this fills the region from a database lookup keyed on the channel
     ''' value, or clears it if nothing is found.
     ''' </summary>
-    Private Sub RefreshLinkedEditorOrClear(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshLinkedEditorOrClear(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChannelLookUp.EditValueChanged
         Try
             ' Does nothing while _isDeleted is set, so the region is not rewritten then.
             If Me._isDeleted Then Exit Sub

@@ -56,7 +56,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         End Try
     End Sub
 
-    Private Sub OnAmountChanged1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmountTextEdit.EditValueChanged
         ' A zero amount is shown in red as a warning. Totals are recalculated after every change
         ' either way.
         If AmountTextEdit.EditValue = 0 Then
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged2(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit29.EditValueChanged
         If TextEdit29.EditValue = 0 Then
             TextEdit29.ForeColor = Color.Red
         Else
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged3(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged3(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit27.EditValueChanged
         If TextEdit27.EditValue = 0 Then
             TextEdit27.ForeColor = Color.Red
         Else
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged4(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged4(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit25.EditValueChanged
         If TextEdit25.EditValue = 0 Then
             TextEdit25.ForeColor = Color.Red
         Else
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged5(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged5(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit23.EditValueChanged
         If TextEdit23.EditValue = 0 Then
             TextEdit23.ForeColor = Color.Red
         Else
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged6(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged6(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit21.EditValueChanged
         If TextEdit21.EditValue = 0 Then
             TextEdit21.ForeColor = Color.Red
         Else
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged7(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged7(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit19.EditValueChanged
         If TextEdit19.EditValue = 0 Then
             TextEdit19.ForeColor = Color.Red
         Else
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged8(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged8(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit17.EditValueChanged
         If TextEdit17.EditValue = 0 Then
             TextEdit17.ForeColor = Color.Red
         Else
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged9(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged9(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit15.EditValueChanged
         If TextEdit15.EditValue = 0 Then
             TextEdit15.ForeColor = Color.Red
         Else
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         RecalculateTotals()
     End Sub
 
-    Private Sub OnAmountChanged10(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountChanged10(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextEdit13.EditValueChanged
         If TextEdit13.EditValue = 0 Then
             TextEdit13.ForeColor = Color.Red
         Else

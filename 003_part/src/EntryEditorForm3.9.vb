@@ -500,7 +500,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         End Try
     End Sub
 
-    Private Sub ColorByZeroValue(sender As Object, e As EventArgs)
+    Private Sub ColorByZeroValue(sender As Object, e As EventArgs) Handles NoteTextEdit.EditValueChanged
         ' Under late binding, a Nothing EditValue also compares equal to zero, so an empty editor
         ' turns red. A DBNull value makes the comparison throw, with no handler here.
         If NoteTextEdit.EditValue = 0 Then
