@@ -351,7 +351,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
 
-    Private Sub ShowInfo(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowInfo(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles GetBarButton1.ItemClick
 
         Try
 

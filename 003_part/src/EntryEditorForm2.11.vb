@@ -187,7 +187,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub ApplyLookupText(sender As Object, e As EventArgs)
+    Private Sub ApplyLookupText(sender As Object, e As EventArgs) Handles GetTextEdit23.EditValueChanged
         Try
             ' If the conversion throws, TextBox12 keeps its previous text and no message
             ' appears.
@@ -310,7 +310,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         AppHelper.OpenFileWithSplash(TextBox9.Text)
     End Sub
 
-    Private Sub ApplyMaxLengthFromTag(sender As Object, e As EventArgs)
+    Private Sub ApplyMaxLengthFromTag(sender As Object, e As EventArgs) Handles DetailGridView.ShownEditor
         Try
 
             ' Only columns whose Tag is an Int32 limit input length. Other columns leave the
@@ -417,7 +417,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End Try
     End Sub
 
-    Private Sub ToggleSwitchCaption(sender As Object, e As EventArgs)
+    Private Sub ToggleSwitchCaption(sender As Object, e As EventArgs) Handles enabledCheck.CheckedChanged
         _isDirty = True
         ' These captions are used without passing through TranslationModule.Translate, unlike the
         ' ones in ToggleCheckCaption.
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End Try
     End Sub
 
-    Private Sub OpenTaskEditor(sender As Object, e As EventArgs)
+    Private Sub OpenTaskEditor(sender As Object, e As EventArgs) Handles ActionButton13.Click
         Try
             If _currentId = 0 Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1144207250), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -473,13 +473,13 @@ Partial Public NotInheritable Class EntryEditorForm2
         End Try
     End Sub
 
-    Private Sub IgnoreInvalidMainRow(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub IgnoreInvalidMainRow(sender As Object, e As InvalidRowExceptionEventArgs) Handles MainGridView.InvalidRowException
         ' NoAction stops the grid from showing its own error dialog for a row that fails
         ' validation.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub HandleMainGridKeys(sender As Object, e As KeyEventArgs)
+    Private Sub HandleMainGridKeys(sender As Object, e As KeyEventArgs) Handles GetMainGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' The Delete key asks the same question as the delete button before removing the
             ' selected rows.
@@ -489,13 +489,13 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub IgnoreInvalidDetailRow(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub IgnoreInvalidDetailRow(sender As Object, e As InvalidRowExceptionEventArgs) Handles DetailGridView.InvalidRowException
         ' NoAction stops the grid from showing its own error dialog for a row that fails
         ' validation.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs)
+    Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs) Handles GetDetailGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, Text18)

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' holds more than 10 characters. A missing third column ends the check after the
     ''' required-column checks have run.
     ''' </summary>
-    Private Sub ValidateGridRow2(ByVal sender As Object, ByVal e As ValidateRowEventArgs)
+    Private Sub ValidateGridRow2(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles MainGridView.ValidateRow
         Try
             Dim view As GridView = sender
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144123753), e, True)
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         _isDirty = True
     End Sub
 
-    Private Sub SetErrorOnValidating(ByVal sender As Object, ByVal e As CancelEventArgs)
+    Private Sub SetErrorOnValidating(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Text4Edit.Validating
         Try
             ' The error icon is set but Cancel is reset to False, so the entry is flagged without
             ' keeping focus in the field.
@@ -407,7 +407,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End Try
     End Sub
 
-    Private Sub HandleGridMouseUp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleGridMouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddressGridView.MouseUp
 
         Dim view As GridView
         view = sender

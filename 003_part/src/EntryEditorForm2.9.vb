@@ -156,7 +156,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End Try
     End Sub
 
-    Private Sub OnActivatedRefreshMenu(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnActivatedRefreshMenu(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         ' The menu is rebuilt only for a saved record whose view menu has no visible links. This
         ' keeps each activation of the window from adding the same items again.
         If (_currentId > 0 And AppHelper.HasNoVisibleLinks(ViewMenu)) Then
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' <summary>
     ''' The glyph follows the checked state, and the bar captions are refreshed after each toggle.
     ''' </summary>
-    Private Sub ToggleCheckedGlyph(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub ToggleCheckedGlyph(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles GetBarCheck01.CheckedChanged
         If GetBarCheck01().Checked Then
             GetBarCheck01().Glyph = ImageResources.GetBitmap0052()
         Else
