@@ -341,7 +341,7 @@ Partial Public NotInheritable Class EntryEditForm7
         End Try
     End Sub
 
-    Private Sub OnFirstToggleChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFirstToggleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles GetCheckEdit7.CheckedChanged
         Call SetFirstPanelVisible(GetCheckEdit7.Checked)
     End Sub
 
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class EntryEditForm7
         GetPictureEdit14.Visible = isVisible
     End Sub
 
-    Private Sub OnSecondToggleChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSecondToggleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles GetCheckEdit6.CheckedChanged
         Call SetSecondPanelVisible(GetCheckEdit6.Checked)
     End Sub
 
@@ -392,7 +392,7 @@ Partial Public NotInheritable Class EntryEditForm7
     ''' <summary>
     ''' All of GroupControl2 is enabled or disabled as one block by GetEnableCheck.
     ''' </summary>
-    Private Sub SetEnabledFromCheck(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SetEnabledFromCheck(ByVal sender As Object, ByVal e As EventArgs) Handles GetEnableCheck.CheckedChanged
         GroupControl2.Enabled = GetEnableCheck.Checked
     End Sub
 
