@@ -217,7 +217,7 @@ Partial Public Class EntryEditForm5
         End If
     End Sub
 
-    Private Sub OnAutoWidthItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnAutoWidthItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ProgressCheckItem.ItemClick
         Try
             LinesGridView.OptionsView.ColumnAutoWidth = ProgressCheckItem.Checked
         Catch
