@@ -177,7 +177,7 @@ Partial Public NotInheritable Class EntryForm2
         End If
     End Sub
 
-    Private Sub OnRefreshTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRefreshTick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
         Try
             ' The timer is stopped during a refresh so that ticks cannot overlap. Finally turns it
             ' back on even if the refresh fails.

@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class EntryForm2
     Inherits XtraForm
 
-    Private Sub SaveEntries_Click(sender As Object, e As EventArgs)
+    Private Sub SaveEntries_Click(sender As Object, e As EventArgs) Handles ImportButton.Click
         Me.ImportButton.Enabled = False
         Try
             Dim sequenceNumber As Integer
