@@ -8,7 +8,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' As an Async Sub event handler, it catches all errors itself because none can reach the
     ''' caller.
     ''' </summary>
-    Private Async Sub SaveAndReloadItem_ItemClick(sender As System.Object, e As ItemClickEventArgs)
+    Private Async Sub SaveAndReloadItem_ItemClick(sender As System.Object, e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick
         Try
             ' Stays disabled while the action runs; the Finally block re-enables it even after a
             ' failure.

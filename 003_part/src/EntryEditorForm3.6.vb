@@ -228,7 +228,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     ''' When the type changes, this fills the category from a database lookup keyed on the type
     ''' value.
     ''' </summary>
-    Private Sub RefreshLinkedEditor(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RefreshLinkedEditor(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TypeLookUp.EditValueChanged
         Try
             ' Does nothing while _isDeleted is set, so the category is not rewritten then.
             If Me._isDeleted Then Exit Sub
