@@ -542,7 +542,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Call OpenAccountEditor(Nothing, Nothing)
     End Sub
 
-    Private Sub RefreshCaption(sender As Object, e As EventArgs)
+    Private Sub RefreshCaption(sender As Object, e As EventArgs) Handles GetText4.EditValueChanged
         Try
             If hasEditMask = True Then
                 ' ConnectionLabel is placed in front of GetText4's text. Any exception leaves

@@ -252,7 +252,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles GetTabControl39.SelectedPageChanged
         Try
             If e.Page Is TabPage2 Then
                 LoadTabData()
@@ -503,7 +503,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub ValidateGridRow(sender As Object, e As ValidateRowEventArgs)
+    Private Sub ValidateGridRow(sender As Object, e As ValidateRowEventArgs) Handles DetailGridView.ValidateRow
         Try
             ' Shared by both grids, so the view is taken from sender rather than a fixed grid.
             Dim view As GridView = DirectCast(sender, GridView)

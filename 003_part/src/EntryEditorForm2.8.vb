@@ -420,7 +420,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         OpenRecordEditor(Nothing, Nothing)
     End Sub
 
-    Private Sub InitializeNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
+    Private Sub InitializeNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles AddressGridView.InitNewRow
         Try
             ' Only the first address row gets a default value in this column.
             If AddressGridView.DataRowCount = 0 Then
