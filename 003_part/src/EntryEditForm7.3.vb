@@ -6,7 +6,7 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class EntryEditForm7
     Inherits XtraForm
 
-    Private Sub SaveClick(sender As Object, e As EventArgs)
+    Private Sub SaveClick(sender As Object, e As EventArgs) Handles SimpleButton9.Click
         Try
             If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.CodeChars(7)) = CallerVerifier.GetString2(-1144101506) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144101514)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
