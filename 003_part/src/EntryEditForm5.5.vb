@@ -8,7 +8,7 @@ Partial Public Class EntryEditForm5
     ''' </summary>
     Private _ratePercent As Decimal
 
-    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles LinesGridView.CellValueChanged
         Try
             ' _isConfirmed is a one-shot guard. It is set just before this form writes a cell with
             ' SetRowCellValue, so the CellValueChanged raised by that write lands here, clears the
@@ -143,18 +143,18 @@ Partial Public Class EntryEditForm5
         End If
     End Sub
 
-    Private Sub OnInitNewRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
+    Private Sub OnInitNewRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles LinesGridView.InitNewRow
         ' Pre-fills this column with 0 because OnValidateRow rejects the row when it is empty.
         LinesGridView.SetRowCellValue(LinesGridView.FocusedRowHandle, LinesGridView.Columns(CallerVerifier.GetString2(-1144123361)), 0)
     End Sub
 
-    Private Sub OnInvalidRowException(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs)
+    Private Sub OnInvalidRowException(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles LinesGridView.InvalidRowException
         ' NoAction suppresses the grid's default error dialog. The row stays invalid, and the
         ' column errors set in OnValidateRow are what the user sees.
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
     End Sub
 
-    Private Sub PopulateLookupColumns(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PopulateLookupColumns(ByVal sender As Object, ByVal e As EventArgs) Handles LinesGridView.ShownEditor
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
             ' Only the product lookup column has its popup columns rebuilt and best-fitted each
@@ -174,7 +174,7 @@ Partial Public Class EntryEditForm5
         End Try
     End Sub
 
-    Private Sub OnValidateRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+    Private Sub OnValidateRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles LinesGridView.ValidateRow
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
             GridHelper.ValidateNonZeroInteger(view, CallerVerifier.GetString2(-1144212385), e)
@@ -206,7 +206,7 @@ Partial Public Class EntryEditForm5
         End Try
     End Sub
 
-    Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles LinesGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' Only Yes deletes. No, Cancel and closing the box all abort, and the default button
             ' is No.
