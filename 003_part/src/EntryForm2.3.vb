@@ -189,7 +189,7 @@ Partial Public NotInheritable Class EntryForm2
         End Try
     End Sub
 
-    Private Sub RefreshGridIfEnabled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshGridIfEnabled(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
         Try
             ' Refreshing is skipped while ImportButton is disabled. Finally still re-enables
             ' ExportButton on that path.

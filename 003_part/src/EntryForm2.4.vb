@@ -16,7 +16,7 @@ Partial Public NotInheritable Class EntryForm2
     ''' </summary>
     Private pplList As String()
 
-    Private Sub OnFocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs)
+    Private Sub OnFocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles SecondaryGridView.FocusedRowChanged
         Try
             ' The full path is folder + listed name + separator + dnld_fldr_name. LoadFiles strips
             ' that same suffix from the names it lists, so the two must be built from the same

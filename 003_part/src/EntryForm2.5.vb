@@ -93,7 +93,7 @@ Partial Public NotInheritable Class EntryForm2
     End Sub
 
 
-    Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KeyGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' The default button is No, so pressing Enter does not delete. Only Yes deletes; No
             ' and Cancel both leave the rows in place.
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class EntryForm2
         End If
     End Sub
 
-    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoSaveCheck.CheckedChanged
         Me.SetControlsVisible(Me.AutoSaveCheck.Checked)
     End Sub
     Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As System.EventArgs)
