@@ -505,7 +505,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub ValidateGridRow(sender As Object, e As ValidateRowEventArgs) Handles DetailGridView.ValidateRow
         Try
-            ' Shared by both grids, so the view is taken from sender rather than a fixed grid.
+            ' The view is taken from sender rather than named.
             Dim view As GridView = DirectCast(sender, GridView)
             ' A row is rejected when this one column is empty.
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144484059), e, True)
