@@ -403,7 +403,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' CloseEditor commits the value still being typed into the cell; without it
             ' UpdateCurrentRow would post the old value.
             MainGridView.CloseEditor()
-            ' The grid is saved only when the row posts, so a row that fails ValidateGridRow is
+            ' The grid is saved only when the row posts, so a row that fails ValidateGridRow2 is
             ' never written.
             If MainGridView.UpdateCurrentRow() Then
                 SaveMainGrid(True)
