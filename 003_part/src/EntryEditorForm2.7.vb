@@ -252,7 +252,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles GetTabControl39.SelectedPageChanged
         Try
             If e.Page Is TabPage2 Then
                 LoadTabData()
@@ -403,7 +403,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' CloseEditor commits the value still being typed into the cell; without it
             ' UpdateCurrentRow would post the old value.
             MainGridView.CloseEditor()
-            ' The grid is saved only when the row posts, so a row that fails ValidateGridRow is
+            ' The grid is saved only when the row posts, so a row that fails ValidateGridRow2 is
             ' never written.
             If MainGridView.UpdateCurrentRow() Then
                 SaveMainGrid(True)
@@ -473,13 +473,13 @@ Partial Public NotInheritable Class EntryEditorForm2
         End Try
     End Sub
 
-    Private Sub IgnoreInvalidMainRow(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub IgnoreInvalidMainRow(sender As Object, e As InvalidRowExceptionEventArgs) Handles MainGridView.InvalidRowException
         ' NoAction stops the grid from showing its own error dialog for a row that fails
         ' validation.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub HandleMainGridKeys(sender As Object, e As KeyEventArgs)
+    Private Sub HandleMainGridKeys(sender As Object, e As KeyEventArgs) Handles GetMainGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' The Delete key asks the same question as the delete button before removing the
             ' selected rows.
@@ -489,13 +489,13 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub IgnoreInvalidDetailRow(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub IgnoreInvalidDetailRow(sender As Object, e As InvalidRowExceptionEventArgs) Handles DetailGridView.InvalidRowException
         ' NoAction stops the grid from showing its own error dialog for a row that fails
         ' validation.
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs)
+    Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs) Handles GetDetailGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, Text18)
@@ -503,9 +503,9 @@ Partial Public NotInheritable Class EntryEditorForm2
         End If
     End Sub
 
-    Private Sub ValidateGridRow(sender As Object, e As ValidateRowEventArgs)
+    Private Sub ValidateGridRow(sender As Object, e As ValidateRowEventArgs) Handles DetailGridView.ValidateRow
         Try
-            ' Shared by both grids, so the view is taken from sender rather than a fixed grid.
+            ' The view is taken from sender rather than named.
             Dim view As GridView = DirectCast(sender, GridView)
             ' A row is rejected when this one column is empty.
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144484059), e, True)
