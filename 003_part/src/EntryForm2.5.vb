@@ -17,14 +17,12 @@ Partial Public NotInheritable Class EntryForm2
         End Try
     End Sub
 
-    Private alad As String
-
-    Private Sub OnPrintClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPrintClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveButton.Click
         Try
-            ' The report opens only when alad has text. Otherwise the user gets a warning instead
+            ' The report opens only when _savedIdsText has text. Otherwise the user gets a warning instead
             ' of an empty preview.
-            If Me.alad.Length > 0 Then
-                FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), CallerVerifier.GetString2(-1144295069) + Me.alad + CallerVerifier.GetString2(-1144100262), False, True, False, False, True)
+            If Me._savedIdsText.Length > 0 Then
+                FormLauncher.OpenPrintPreview(Me, String.Empty, CallerVerifier.GetString2(-1144295002), CallerVerifier.GetString2(-1144295069) + Me._savedIdsText + CallerVerifier.GetString2(-1144100262), False, True, False, False, True)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295101)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Warning)
             End If
