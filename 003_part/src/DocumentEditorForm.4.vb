@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class DocumentEditorForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub SaveContent(sender As Object, e As EventArgs)
+    Private Sub SaveContent(sender As Object, e As EventArgs) Handles SubmitButton.Click
         Try
             If _statusText.Length > 0 Then
                 Dim cmd As SqlClient.SqlCommand
@@ -140,11 +140,11 @@ Partial Public NotInheritable Class DocumentEditorForm
         RefreshPreviews(Nothing, Nothing)
     End Sub
 
-    Private Sub OnEditorLeave(sender As Object, e As EventArgs)
+    Private Sub OnEditorLeave(sender As Object, e As EventArgs) Handles DocumentEditor.Leave
         RefreshPreviews(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenSecondaryForm(sender As Object, e As EventArgs)
+    Private Sub OpenSecondaryForm(sender As Object, e As EventArgs) Handles btnQRResim.Click
         Try
             ' An owned form already open for this button is brought forward. Otherwise a new one
             ' is made owned, so it closes along with this window.
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class DocumentEditorForm
         End Try
     End Sub
 
-    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles TabControl.SelectedPageChanged
         Try
             If Not e.Page Is Nothing Then
                 ' Only the HTML view tab needs the preview rebuilt when it is shown.
@@ -185,11 +185,11 @@ Partial Public NotInheritable Class DocumentEditorForm
         End Try
     End Sub
 
-    Private Sub OnEditorKeyUp(sender As Object, e As EventArgs)
+    Private Sub OnEditorKeyUp(sender As Object, e As EventArgs) Handles DocumentEditor.KeyUp
         RefreshPreviews(Nothing, Nothing)
     End Sub
 
-    Private Sub OnEditorValidated(sender As Object, e As EventArgs)
+    Private Sub OnEditorValidated(sender As Object, e As EventArgs) Handles DocumentEditor.Validated
         RefreshPreviews(Nothing, Nothing)
     End Sub
 End Class

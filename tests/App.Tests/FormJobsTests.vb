@@ -52,6 +52,15 @@ Public Class FormJobsTests
         Next
     End Sub
 
+    ''' <summary>Presses OK on each message box that comes up while work runs.</summary>
+    Private Shared Sub AnsweringMessageBoxes(work As Action)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(box) box.Close())
+            timer.Start()
+            work()
+        End Using
+    End Sub
+
     Private Shared Function BarButton(parent As Control, caption As String) As ToolStripItem
         For Each strip In parent.Controls.OfType(Of ToolStrip)()
             Dim item = strip.Items.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Text = caption)
@@ -114,6 +123,22 @@ Public Class FormJobsTests
             Assert.Equal(3, view.DataRowCount)
             Assert.Equal("R-0003", view.GetRowCellValue(2, "ReceiptNo"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentEditorSaveButtonWritesTheTextBackAndClosesTheWindow()
+        Run("CREATE TABLE notes (Id INTEGER PRIMARY KEY, Body TEXT)", "INSERT INTO notes VALUES (7, 'old text')")
+        ' As DataEntryForm2 opens a record's text: its table, field, key filter and id (the
+        ' program's field and filter are hidden strings, so the test names its own).
+        Dim form As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, "notes", "Body", "WHERE Id = @ID", 7, String.Empty)
+        ' Its read of the stored text is made of hidden strings, which no database can run: the
+        ' form says so in a message box and opens empty.
+        AnsweringMessageBoxes(Sub() Open(form))
+        form.notesMemo.Text = "<p>new text</p>"
+        form.SubmitButton.PerformClick()
+        Application.DoEvents()
+        Assert.True(form.IsDisposed)
+        Assert.Equal("<p>new text</p>", DataAccess2.ExecuteScalarString("SELECT Body FROM notes WHERE Id = 7"))
     End Sub
 
     <Fact>

@@ -31,6 +31,8 @@ namespace DevExpress.XtraRichEdit
         public RichEditControl()
         {
             Controls.Add(box);
+            // Keys typed into the text reach the editor's own KeyUp, as they do in the editor it stands in for.
+            box.KeyUp += (s, e) => OnKeyUp(e);
             Document = new Document(() => box.Text, t => box.Text = t, () => box.Rtf, r => box.Rtf = r, () => box.Font);
         }
         public Document Document { get; }
