@@ -149,7 +149,7 @@ Partial Public NotInheritable Class DataRebuildForm
         dialog.ShowDialog()
     End Sub
 
-    Private Sub UpdateSelectionCount(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateSelectionCount(ByVal sender As Object, ByVal e As EventArgs) Handles PageCheckCombo.EditValueChanged
         Try
             Dim count As Integer
             ' Nothing also compares equal to String.Empty in VB, so an unset value counts as 0.
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
     End Function
 
-    Private Sub ExportToXml(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExportToXml(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
         Me.CancelButton.Enabled = False
 
 

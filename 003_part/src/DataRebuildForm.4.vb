@@ -285,7 +285,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
 #Region "ListParam"
 
-    Private Sub ProductCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ProductCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ProductCheckCombo.EditValueChanged
         Try
             Dim Uzunluk As Integer
             ' The count is the number of comma-separated values, so "A,B,C" gives 3. An empty
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
         End Try
     End Sub
-    Private Sub StatusCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub StatusCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles StatusCheckCombo.EditValueChanged
         Try
             ' Short limits the count to 32767, and a conversion error is swallowed by the empty
             ' Catch.
@@ -318,7 +318,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
         End Try
     End Sub
-    Private Sub RegionCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RegionCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RegionCheckCombo.EditValueChanged
         Try
             Dim Uzunluk As Short
             If RegionCheckCombo.EditValue = String.Empty Then
@@ -331,7 +331,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
         End Try
     End Sub
-    Private Sub GroupCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub GroupCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles GroupCheckCombo.EditValueChanged
         Try
             Dim Uzunluk As Short
             If GroupCheckCombo.EditValue = String.Empty Then
@@ -344,7 +344,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
         End Try
     End Sub
-    Private Sub PrimaryCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PrimaryCheckCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PrimaryCheckCombo.EditValueChanged
         Try
             Dim Uzunluk As Short
             If PrimaryCheckCombo.EditValue = String.Empty Then

@@ -7,11 +7,11 @@ Partial Public NotInheritable Class DataRebuildForm
     Private Sub UpdateTitle(sender As Object, e As EventArgs)
         ExportPathEdit.Text = AppHelper.BrowseForSaveFile(CallerVerifier.GetString2(-1144010948), ExportPathEdit.Text)
     End Sub
-    Private Sub ApplyDateRangeState(sender As Object, e As EventArgs)
+    Private Sub ApplyDateRangeState(sender As Object, e As EventArgs) Handles IncludeDetailsCheck.CheckedChanged
         DetailsPanel.Enabled = IncludeDetailsCheck.Checked
         DatesGroup.Enabled = IncludeDetailsCheck.Checked
     End Sub
-    Private Sub ApplyFilterState(sender As Object, e As EventArgs)
+    Private Sub ApplyFilterState(sender As Object, e As EventArgs) Handles IncludeTotalsCheck.CheckedChanged
         TotalsGroup.Enabled = IncludeTotalsCheck.Checked
         StatusGroup.Enabled = IncludeTotalsCheck.Checked
     End Sub
