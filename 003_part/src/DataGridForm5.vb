@@ -153,7 +153,7 @@ Public NotInheritable Class DataGridForm5
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
-    Private Sub GridView_RowIndicatorCustomDraw(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs)
+    Private Sub GridView_RowIndicatorCustomDraw(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView.CustomDrawRowIndicator
         Dim v As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
             ' Row handles start at 0, so the indicator shows 1-based numbers; negative handles are
@@ -225,7 +225,7 @@ Public NotInheritable Class DataGridForm5
         End Try
     End Function
 
-    Private Sub DataGridForm5_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub DataGridForm5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' Enter is ignored explicitly; only Escape closes the form.
         If e.KeyChar = Chr(Keys.Enter) Then
             Exit Sub

@@ -258,7 +258,7 @@ Public NotInheritable Class RecordBrowserForm
         Me.Close()
     End Sub
 
-    Private Sub RecordView_DoubleClick_1(sender As Object, e As EventArgs)
+    Private Sub RecordView_DoubleClick_1(sender As Object, e As EventArgs) Handles RecordView.DoubleClick
     End Sub
 
     Private Sub CancelMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CancelMenuItem.Click

@@ -268,7 +268,7 @@ Public NotInheritable Class RecordPickerForm3
         Me.RecordsView.OptionsView.ShowAutoFilterRow = Me.AutoFilterItem.Checked
     End Sub
 
-    Private Sub RecordsView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub RecordsView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles RecordsView.CustomDrawRowIndicator
         Dim view As GridView = CType(sender, GridView)
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then e.Info.DisplayText = (e.RowHandle + 1).ToString()
     End Sub
