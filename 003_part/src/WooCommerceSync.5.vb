@@ -246,7 +246,7 @@ Partial Public NotInheritable Class WooCommerceSync
             SplashScreenManager.ShowForm(AppHost, GetType(WaitForm), True, True, False)
             Dim ds1 As DataSet
             'Customers info :
-            Dim dtCusts As New DataTable("CustInfo")
+            Dim dtCusts As New DataTable("customers")
 
             DataAccess.AddIntColumn(dtCusts, "customer_id", -1, False, 0, False)
             DataAccess.AddStringColumn(dtCusts, "first_name", False, 0, String.Empty, String.Empty, -1)

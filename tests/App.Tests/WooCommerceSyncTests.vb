@@ -8,7 +8,8 @@ Imports WooCommerceNET.WooCommerce.v3
 ''' <summary>
 ''' The WooCommerce product sync's read of the shop, WooCommerceSync.GetProductsAsync as
 ''' ProductImportForm and ProductSyncForm run it, and the shop check the sync runs first
-''' (SetFlagAsync, joined by issue 9), against a local listener that stands for the shop. The shop
+''' (SetFlagAsync, joined by issue 9), and CustomerForm's read of the shop's customers, against a
+''' local listener that stands for the shop. The shop
 ''' URL and key pair are the program's registry settings (under the sync's names and the check's):
 ''' the test points them at the listener and puts the settings key back afterwards. Here, as on the program's window
 ''' thread, the awaits resume through the WinForms synchronization context, so the test turns that
@@ -19,6 +20,7 @@ Public Class WooCommerceSyncTests
 
     Private Const TestKey As String = "Software\App.Tests.WooCommerce"
     Private ReadOnly _savedSettings As RegistryKey = DataAccess.SettingsKey
+    Private ReadOnly _savedConnectionMode As Integer = DatabaseHelper.ConnectionMode
     Private ReadOnly _listener As New HttpListener()
     Private ReadOnly _requests As New List(Of Specialized.NameValueCollection)
     Private ReadOnly _paths As New List(Of String)
@@ -44,6 +46,7 @@ Public Class WooCommerceSyncTests
         DataAccess.SettingsKey.Close()
         Registry.CurrentUser.DeleteSubKeyTree(TestKey)
         DataAccess.SettingsKey = _savedSettings
+        DatabaseHelper.ConnectionMode = _savedConnectionMode
     End Sub
 
     ''' <summary>Answers the requests, one page each, keeping each request's path and query.</summary>
@@ -115,5 +118,30 @@ Public Class WooCommerceSyncTests
         check = WooCommerceSync.SetFlagAsync(False)
         RunMessageLoopUntil(Task.WhenAll(refused, check), "the shop's refusal was not read")
         Assert.False(check.Result)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerFormReadsTheShopsCustomersPageAfterPage()
+        ' CustomerForm reads the shop under its own setting names, on a connection in mode 2.
+        DataAccess.SettingsKey.SetValue("WooCommerceUrl", DataAccess.SettingsKey.GetValue("WebSiteAdd"))
+        DataAccess.SettingsKey.SetValue("WooCommerceKey", "ck_customers")
+        DataAccess.SettingsKey.SetValue("WooCommerceSecret", "cs_customers")
+        DatabaseHelper.ConnectionMode = 2
+        Dim shop = ServeAsync(200, "[{""id"":5,""name"":""Chairs""}]",
+            "[{""id"":21,""first_name"":""Anna"",""last_name"":""Nowak"",""email"":""anna@example.test"",""username"":""anna"",""date_created"":""2024-03-01T10:00:00""}," &
+            "{""id"":22,""first_name"":""Jan"",""last_name"":""Kowal"",""email"":""jan@example.test"",""username"":""jan"",""date_created"":""2024-03-02T11:00:00""}]",
+            "[]")
+        ' As the main window's item opens it: its Load checks the shop, then reads its customers
+        ' until a page comes back empty. (Their table, WooCommerceSync.BuildProductTable, takes
+        ' its column types from hidden strings, so here it makes no columns and the grid stays
+        ' empty.)
+        Using form As New CustomerForm(1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, String.Empty)
+            form.Show()
+            ' The load is done when its Finally turns the form's load item back on.
+            Dim loaded = Task.Run(Sub() Threading.SpinWait.SpinUntil(Function() form.LoadCustomersItem.Enabled, 10000))
+            RunMessageLoopUntil(Task.WhenAll(shop, loaded), "the form did not read the shop's customers")
+        End Using
+        Assert.Equal({"/wp-json/wc/v3/products/categories", "/wp-json/wc/v3/customers", "/wp-json/wc/v3/customers"}, _paths)
+        Assert.Equal({"ck_test", "ck_customers", "ck_customers"}, _requests.Select(Function(query) query("oauth_consumer_key")))
     End Sub
 End Class
