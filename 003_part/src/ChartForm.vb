@@ -88,7 +88,7 @@ Public NotInheritable Class ChartForm
 
             ChartExporter.ApplySeriesStyle(ChartExporter.GetChartTypeIndex(Me.ChartTypeItem.EditValue), mySeries, objChart)
 
-            If Me.ChartTypeItem.EditValue.IndexOf("3d") Then
+            If Me.ChartTypeItem.EditValue.IndexOf("3d") >= 0 Then
                 With CType(objChart.Diagram, DevExpress.XtraCharts.XYDiagram3D)
                     .ZoomPercent = 170
                     .RuntimeRotation = True
