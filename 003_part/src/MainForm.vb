@@ -242,7 +242,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleResetLabelClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleResetLabelClick(ByVal sender As Object, ByVal e As EventArgs) Handles FourthButton.Click
         Me.FourthButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485))
         Me.FourthButton.Visible = False
     End Sub
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class MainForm
     Private Sub HandleOpenWebsiteClick(sender As Object, e As EventArgs)
         System.Diagnostics.Process.Start(CallerVerifier.GetString2(-1142037820))
     End Sub
-    Private Sub HandleToggleVisibilityChanged(sender As Object, e As EventArgs)
+    Private Sub HandleToggleVisibilityChanged(sender As Object, e As EventArgs) Handles OptionCheckOne.CheckedChanged
         Me.OptionCheckSix.Visible = Me.OptionCheckOne.Checked
     End Sub
 
