@@ -128,7 +128,7 @@ Partial Public NotInheritable Class CoinCounterForm
         End With
     End Sub
 
-    Private Sub OnFiveHundredChanged(sender As Object, e As EventArgs)
+    Private Sub OnFiveHundredChanged(sender As Object, e As EventArgs) Handles SpinEdit01.EditValueChanged
         UpdateSpinState(SpinEdit01, PictureEdit01)
     End Sub
 
@@ -144,41 +144,40 @@ Partial Public NotInheritable Class CoinCounterForm
         End With
     End Sub
 
-    Private Sub OnTwoHundredChanged(sender As Object, e As EventArgs)
+    Private Sub OnTwoHundredChanged(sender As Object, e As EventArgs) Handles SpinEdit02.EditValueChanged
         UpdateSpinState(SpinEdit02, PictureEdit02)
     End Sub
 
-    Private Sub OnOneHundredChanged(sender As Object, e As EventArgs)
+    Private Sub OnOneHundredChanged(sender As Object, e As EventArgs) Handles SpinEdit03.EditValueChanged
         UpdateSpinState(SpinEdit03, PictureEdit03)
     End Sub
-    Private Sub OnFiftyChanged(sender As Object, e As EventArgs)
+    Private Sub OnFiftyChanged(sender As Object, e As EventArgs) Handles SpinEdit04.EditValueChanged
         UpdateSpinState(SpinEdit04, PictureEdit04)
     End Sub
-    Private Sub OnTwentyChanged(sender As Object, e As EventArgs)
+    Private Sub OnTwentyChanged(sender As Object, e As EventArgs) Handles SpinEdit05.EditValueChanged
         UpdateSpinState(SpinEdit05, PictureEdit05)
     End Sub
-    Private Sub OnTenChanged(sender As Object, e As EventArgs)
+    Private Sub OnTenChanged(sender As Object, e As EventArgs) Handles SpinEdit06.EditValueChanged
         UpdateSpinState(SpinEdit06, PictureEdit06)
     End Sub
-    Private Sub OnFiveChanged(sender As Object, e As EventArgs)
+    Private Sub OnFiveChanged(sender As Object, e As EventArgs) Handles SpinEdit07.EditValueChanged
         UpdateSpinState(SpinEdit07, PictureEdit07)
     End Sub
-    Private Sub OnTwoChanged(sender As Object, e As EventArgs)
+    Private Sub OnTwoChanged(sender As Object, e As EventArgs) Handles SpinEdit08.EditValueChanged
         UpdateSpinState(SpinEdit08, PictureEdit08)
     End Sub
-    Private Sub OnOneChanged(sender As Object, e As EventArgs)
+    Private Sub OnOneChanged(sender As Object, e As EventArgs) Handles SpinEdit09.EditValueChanged
         UpdateSpinState(SpinEdit09, PictureEdit09)
     End Sub
-    Private Sub OnHalfChanged(sender As Object, e As EventArgs)
+    Private Sub OnHalfChanged(sender As Object, e As EventArgs) Handles spinEdit10.EditValueChanged
         UpdateSpinState(SpinEdit10, PictureEdit10)
     End Sub
-    Private Sub OnTwentyCentChanged(sender As Object, e As EventArgs)
+    Private Sub OnTwentyCentChanged(sender As Object, e As EventArgs) Handles spinEdit11.EditValueChanged
         UpdateSpinState(SpinEdit11, PictureEdit11)
     End Sub
 
     ''' <summary>
-    ''' The four cent spinners are wired here through Handles. The handlers for the larger
-    ''' denominations carry no Handles clause.
+    ''' The four cent spinners are wired here through Handles.
     ''' </summary>
     Private Sub OnTenCentChanged(sender As Object, e As EventArgs) Handles TenCentSpin.EditValueChanged
         UpdateSpinState(TenCentSpin, TenCentPicture)
