@@ -438,7 +438,7 @@ Partial Public NotInheritable Class DataBrowserForm
         End Try
     End Sub
 
-    Private Sub OnEndDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEndDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndDateEdit.EditValueChanged
         _isDirty = True
         ' Each end-date change overwrites GetFirstDateEdit with the same value.
         GetFirstDateEdit.DateTime = EndDateEdit.DateTime
@@ -507,7 +507,7 @@ Partial Public NotInheritable Class DataBrowserForm
         End Try
     End Sub
 
-    Private Sub OnPaymentWayChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPaymentWayChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryLookUp.EditValueChanged
         _isDirty = True
         UpdatePaymentVisibility()
     End Sub
@@ -516,7 +516,7 @@ Partial Public NotInheritable Class DataBrowserForm
         _isDirty = True
     End Sub
 
-    Private Sub OnInvoiceTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnInvoiceTypeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuaternaryLookUp.EditValueChanged
         _isDirty = True
 
         Try
@@ -544,7 +544,7 @@ Partial Public NotInheritable Class DataBrowserForm
         End Try
     End Sub
 
-    Private Sub OnSameDeliveryChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSameDeliveryChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryCheckEdit.CheckedChanged
         _isDirty = True
         ' The label and date are enabled only while the box is checked.
         GetThirteenthLabel.Enabled = SecondaryCheckEdit.Checked
@@ -552,7 +552,7 @@ Partial Public NotInheritable Class DataBrowserForm
         GetFirstDateEdit.Enabled = SecondaryCheckEdit.Checked
     End Sub
 
-    Private Sub OnShipAddressChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnShipAddressChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryCheckEdit.CheckedChanged
         _isDirty = True
         ' The combo, label and button are shown or hidden together.
         GetFirstComboBox.Visible = TertiaryCheckEdit.Checked
@@ -565,7 +565,7 @@ Partial Public NotInheritable Class DataBrowserForm
         _isDirty = True
     End Sub
 
-    Private Sub OnUseSeatChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnUseSeatChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryCheckEdit.CheckedChanged
         _isDirty = True
         SetSeatFieldsVisibility(PrimaryCheckEdit.Checked)
     End Sub
@@ -605,11 +605,11 @@ Partial Public NotInheritable Class DataBrowserForm
         _isDirty = True
     End Sub
 
-    Private Sub OnSecondMemoDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSecondMemoDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetSecondMemo.DoubleClick
         FormLauncher.ShowMemoEditor(GetSecondMemo)
     End Sub
 
-    Private Sub OnFirstMemoDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFirstMemoDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetFirstMemo.DoubleClick
         FormLauncher.ShowMemoEditor(GetFirstMemo)
     End Sub
 

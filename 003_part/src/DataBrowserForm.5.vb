@@ -48,7 +48,7 @@ Partial Public NotInheritable Class DataBrowserForm
     ''' <summary>
     ''' The form counts as unsaved from the moment it is shown.
     ''' </summary>
-    Private Sub OnFormShown(sender As Object, e As EventArgs)
+    Private Sub OnFormShown(sender As Object, e As EventArgs) Handles Me.Shown
         _isDirty = True
         If GridHelper.ValidateLookUpEdit(ColorLookUp, String.Empty, False, False) Then FirstCheckEdit.Checked = True
     End Sub
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class DataBrowserForm
         Return record
     End Function
 
-    Private Sub RefreshRecord(sender As Object, e As EventArgs)
+    Private Sub RefreshRecord(sender As Object, e As EventArgs) Handles FirstButton.Click
         Try
             ' The button stays disabled while the page is fetched. Finally re-enables it on every
             ' path, including the early Returns.
