@@ -493,7 +493,7 @@ NextRow:
 		End Try
 	End Sub
 
-	Private Sub OnSaveButtonClick(sender As Object, e As EventArgs)
+	Private Sub OnSaveButtonClick(sender As Object, e As EventArgs) Handles SaveButton.Click
 		Try
 			' The button stays disabled while ApplySettings runs so a second click cannot start a
 			' parallel save. Finally turns it back on, even after an error.

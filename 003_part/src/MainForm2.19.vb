@@ -256,7 +256,7 @@ Partial Public Class MainForm2
         End Try
     End Sub
 
-    Private Sub OnSerialTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSerialTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
         Try
             ' The timer is stopped while the port buffer is read so ticks do not overlap. Finally
             ' restarts it even after an error.
@@ -287,7 +287,7 @@ Partial Public Class MainForm2
         End Try
     End Sub
 
-    Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
         Try
             ' Stopped during processing and restarted in Finally, so one slow lookup cannot stack
             ' up ticks.
