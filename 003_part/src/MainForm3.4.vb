@@ -107,7 +107,7 @@ Partial Public Class MainForm3
 
         End Try
     End Sub
-    Private Sub OnLookUpChanged(sender As Object, e As System.EventArgs)
+    Private Sub OnLookUpChanged(sender As Object, e As System.EventArgs) Handles LookUpEdit1.EditValueChanged
 
 
         ' The translated text is used as a format pattern with the lookup text as argument 0. A
