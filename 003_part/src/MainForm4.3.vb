@@ -128,7 +128,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub ToggleFindPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleFindPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FirstCheckItem.CheckedChanged
         If FirstCheckItem.Checked Then
             MainGridView.OptionsFind.AllowFindPanel = True
             ' AlwaysVisible keeps the find panel open so it cannot be closed on its own while the
@@ -144,11 +144,11 @@ Partial Public NotInheritable Class MainForm4
         End If
     End Sub
 
-    Private Sub ToggleGroupPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleGroupPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FourthCheckItem.CheckedChanged
         MainGridView.OptionsView.ShowGroupPanel = FourthCheckItem.Checked
     End Sub
 
-    Private Sub ToggleAutoFilterRow(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleAutoFilterRow(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondCheckItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = SecondCheckItem.Checked
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class MainForm4
         Call GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
-    Private Sub ToggleMultiSelect(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleMultiSelect(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifthCheckItem.CheckedChanged
 
         ' The selection mode follows FifthCheckItem, the same item read by ToggleColumnIndicator.
         If FifthCheckItem.Checked Then
@@ -182,7 +182,7 @@ Partial Public NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub SyncMultiSelect(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub SyncMultiSelect(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SixthCheckItem.CheckedChanged
         MainGridView.OptionsSelection.MultiSelect = SixthCheckItem.Checked
     End Sub
 
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub ToggleColumnAutoWidth(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleColumnAutoWidth(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SeventhCheckItem.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = SeventhCheckItem.Checked
     End Sub
 
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs) Handles MainGridView.CellValueChanging
         If e.Column.FieldName = CallerVerifier.GetString2(-1144258481) Then
             ' The new value is passed in so the edited row counts by the value being applied, not
             ' the one read from the cell.
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class MainForm4
         End If
     End Sub
 
-    Private Sub OnCheckColumnChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
+    Private Sub OnCheckColumnChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs) Handles MainGridView.CellValueChanged
         If e.Column.FieldName = CallerVerifier.GetString2(-1144258481) Then
             ' Passing -1 recounts every row from the cells.
             Call UpdateCheckedCount(-1, False)

@@ -324,7 +324,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub UpdatePreviewImage(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub UpdatePreviewImage(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles MainGridView.FocusedRowChanged
         Try
             ' The image is loaded only while the preview toggle is checked. When the toggle is
             ' unchecked, the last image stays in the editor.
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub ToggleImagePreview(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleImagePreview(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GetShowPreviewItem.CheckedChanged
         ' The preview bar's visibility follows the toggle's checked state.
         If Me.GetShowPreviewItem.Checked Then
             Me.SecondBar.Visible = True
