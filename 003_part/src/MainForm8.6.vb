@@ -348,7 +348,7 @@ Partial Public NotInheritable Class MainForm8
     ''' CheckEdit11. UpdateDependentControlsEnabled narrows them again only when one of those boxes
     ''' changes.
     ''' </summary>
-    Private Sub UpdateGroupEnabledState(sender As Object, e As EventArgs)
+    Private Sub UpdateGroupEnabledState(sender As Object, e As EventArgs) Handles LookUpEdit33.EditValueChanged
         Try
             If LookUpEdit33.EditValue = 0 Then
                 GridGroup.Enabled = True
@@ -426,7 +426,7 @@ Partial Public NotInheritable Class MainForm8
 
         End Try
     End Sub
-    Private Sub OnUseOptionChanged(sender As Object, e As EventArgs)
+    Private Sub OnUseOptionChanged(sender As Object, e As EventArgs) Handles ChangedCheck.CheckedChanged
         SetOptionControlsEnabled(ChangedCheck.Checked)
     End Sub
     ''' <summary>

@@ -1,7 +1,7 @@
 Partial Public Class MainForm8
     Inherits DevExpress.XtraEditors.XtraForm
     Private isLoaded As Boolean
-    Private Sub UpdateSelectionTag(sender As Object, e As EventArgs)
+    Private Sub UpdateSelectionTag(sender As Object, e As EventArgs) Handles RecordLookUp.EditValueChanged
         Try
             ' The handler can fire while the form is still initialising, so nothing runs until the
             ' form is loaded.
@@ -52,7 +52,7 @@ Partial Public Class MainForm8
     Private Sub CopyCaptionText(sender As Object, e As EventArgs)
         AppHelper.OpenDirectoryOfFile(TextEdit01.Text)
     End Sub
-    Private Sub ToggleEnabledOnValue(sender As Object, e As EventArgs)
+    Private Sub ToggleEnabledOnValue(sender As Object, e As EventArgs) Handles ModeEdit.EditValueChanged
         Try
             ' Only mode 4 enables the date lookup. Any other value disables it, and if reading it
             ' throws, the state is left unchanged.
@@ -64,7 +64,7 @@ Partial Public Class MainForm8
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub UpdateCheckBoxText(sender As Object, e As EventArgs)
+    Private Sub UpdateCheckBoxText(sender As Object, e As EventArgs) Handles autoCheck.CheckedChanged
         autoCheck.Text = IIf(autoCheck.Checked, CallerVerifier.GetString2(-1144023861), CallerVerifier.GetString2(-1144024232))
     End Sub
     Private Sub OpenLinkedForm(sender As Object, e As EventArgs)
