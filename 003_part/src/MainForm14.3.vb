@@ -287,7 +287,7 @@ Partial Public NotInheritable Class MainForm14
         End If
     End Sub
 
-    Private Sub LoadRecordFromProcedure(sender As Object, e As EventArgs)
+    Private Sub LoadRecordFromProcedure(sender As Object, e As EventArgs) Handles GetButton98.Click
         Try
             Try
                 Dim aranacak As String
