@@ -410,7 +410,7 @@ Public NotInheritable Class CustomerForm
             Me.IsBusy = True
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim col1 As GridColumn = Me.CustomerView.Columns.ColumnByFieldName("GridColumn1")
-            Dim col2 As GridColumn = Me.CustomerView.Columns("wysylane")
+            Dim col2 As GridColumn = Me.CustomerView.Columns("wyslane")
             Me.CustomerGrid.BeginUpdate()
             For k As Integer = 0 To Me.CustomerView.DataRowCount - 1
                 If Me.CustomerView.GetRowCellValue(k, col2) > 0 Then
