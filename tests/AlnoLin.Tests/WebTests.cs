@@ -29,7 +29,7 @@ namespace AlnoLin.Tests
                 aade.RequestInvoicesURL = server.Url + "RequestTransmittedDocs?";
 
                 aade.SendInvoices("<InvoicesDoc><invoice/></InvoicesDoc>");
-                WaitFor(() => aade.SendInvoicesResponse != null || aade.SendInvoicesException != null);
+                WaitFor(() => aade.SendInvoicesResponseContent != null || aade.SendInvoicesException != null);
                 Assert.Null(aade.SendInvoicesException);
                 Assert.Contains("<statusCode>Success</statusCode>", aade.SendInvoicesResponseContent);
 
