@@ -75,7 +75,7 @@ namespace AlnoLin.Tests
             string shim = Path.Combine(Path.GetTempPath(), "alnolin-pty-modem-lines.so");
             Run("gcc", "-shared -fPIC -o " + shim + " " + Path.Combine(tests, "pty_modem_lines.c") + " -ldl", null);
             var child = new ProcessStartInfo("mono", "\"" + Environment.GetCommandLineArgs()[0] + "\" \""
-                + Path.Combine(tests, "AlnoLin.Tests.dll") + "\" -parallel none -method \"" + typeof(SerialDeviceTests).FullName + "." + testMethod + "\"");
+                + Path.Combine(tests, "AlnoLin.Tests.dll") + "\" -parallel none -noappdomain -method \"" + typeof(SerialDeviceTests).FullName + "." + testMethod + "\"");
             child.EnvironmentVariables["LD_PRELOAD"] = shim;
             child.EnvironmentVariables[ChildMark] = "1";
             Run(null, null, child);
