@@ -316,7 +316,7 @@ Partial Public NotInheritable Class GridForm4
 
    End Sub
 
-   Private Sub ToggleFindPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+   Private Sub ToggleFindPanel(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterCheckItem.CheckedChanged
       If FilterCheckItem.Checked Then
          DataView.OptionsFind.AllowFindPanel = True
          ' AlwaysVisible is set together with AllowFindPanel. While AlwaysVisible is True,
@@ -333,14 +333,14 @@ Partial Public NotInheritable Class GridForm4
 
    End Sub
 
-   Private Sub ToggleAutoFilterRow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+   Private Sub ToggleAutoFilterRow(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles GroupCheckItem.CheckedChanged
 
       ' The filter row follows the check item directly, with no other state kept.
       DataView.OptionsView.ShowAutoFilterRow = GroupCheckItem.Checked
 
    End Sub
 
-   Private Sub CommitEdits(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+   Private Sub CommitEdits(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportButton.ItemClick
       ' This pushes the value from any open in-place editor into the row before it is validated.
       DataView.CloseEditor()
       ' UpdateCurrentRow returns False when row validation fails. In that case nothing is saved

@@ -39,7 +39,7 @@ Partial Public NotInheritable Class GridForm4
         End Try
     End Sub
 
-    Private Sub OnCellValueChanged(sender As Object, e As CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles DataView.CellValueChanged
         Try
             ' Programmatic fills during loading must not trigger the lookups.
             If isloading Then Exit Sub
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class GridForm4
         End Try
     End Sub
 
-    Private Sub OnInvalidRowException(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs)
+    Private Sub OnInvalidRowException(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs) Handles DataView.InvalidRowException
         ' NoAction suppresses the grid's own error dialog, and the invalid row keeps focus until
         ' it is corrected or its edits are cancelled.
         e.ExceptionMode = ExceptionMode.NoAction
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class GridForm4
     ''' Each call checks one required column of the row being validated. Any exception is swallowed,
     ''' so the row is then judged only by checks that already ran.
     ''' </summary>
-    Private Sub OnValidateRow(sender As Object, e As ValidateRowEventArgs)
+    Private Sub OnValidateRow(sender As Object, e As ValidateRowEventArgs) Handles DataView.ValidateRow
         Try
             Dim View As GridView = sender
             GridHelper.ValidateColumnNotEmpty(View, CallerVerifier.GetString2(-1144249907), e, True)
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class GridForm4
         End Try
     End Sub
 
-    Private Sub OnDeleteKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnDeleteKeyDown(sender As Object, e As KeyEventArgs) Handles DataView.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' Button2 (No) is the default, so Enter does not delete. No, Cancel and closing the
             ' box all abort.
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class GridForm4
     ''' <summary>
     ''' This forwards to CommitEdits, the same action as F6.
     ''' </summary>
-    Private Sub DeselectAll(sender As Object, e As EventArgs)
+    Private Sub DeselectAll(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
         CommitEdits(Nothing, Nothing)
     End Sub
 
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class GridForm4
     ''' for them. The settings-backed columns use the same name as the settings key, and they fall
     ''' back to DBNull when nothing is stored.
     ''' </summary>
-    Private Sub InitializeNewRow(sender As Object, e As InitNewRowEventArgs)
+    Private Sub InitializeNewRow(sender As Object, e As InitNewRowEventArgs) Handles DataView.InitNewRow
         Try
 
             DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144234504)), 0.0)
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class GridForm4
         End If
     End Sub
 
-    Private Sub ApplyValueTransform(sender As Object, e As EventArgs)
+    Private Sub ApplyValueTransform(sender As Object, e As EventArgs) Handles UndoMenuItem.Click
         Try
             ' The picker starts from the cell's current path when there is one, otherwise from an
             ' empty string.
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class GridForm4
         End Try
     End Sub
 
-    Private Sub OpenDetailForm(sender As Object, e As EventArgs)
+    Private Sub OpenDetailForm(sender As Object, e As EventArgs) Handles FilterMenuItem.Click
         Try
 
             If AppHelper.IsNullOrEmptyValue(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327)))) Then

@@ -91,7 +91,7 @@ Partial Public NotInheritable Class GridForm4
         Catch
         End Try
     End Sub
-    Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoCheckItem.CheckedChanged
         ' The group panel follows the check item, so both stay in step on every click.
         DataView.OptionsView.ShowGroupPanel = AutoCheckItem.Checked
     End Sub
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class GridForm4
         ShowFocusedRowDialog(Nothing, Nothing)
 
     End Sub
-    Private Sub HandleBItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HandleBItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SortButton.ItemClick
 
         ApplyValueTransform(Nothing, Nothing)
 
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class GridForm4
 
     End Sub
 
-    Private Sub HandleDItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HandleDItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CloseButton.ItemClick
 
         OpenDetailForm(Nothing, Nothing)
 
