@@ -80,7 +80,7 @@ Partial Public NotInheritable Class ProductSyncForm
         End Try
     End Sub
 
-    Private Sub OnRowIndicatorCustomDraw(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
+    Private Sub OnRowIndicatorCustomDraw(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles ResultGridView.CustomDrawRowIndicator
         Try
             Dim view As GridView = CType(sender, GridView)
             ' RowHandle is 0-based, so the indicator shows row 1 for handle 0. Negative handles,
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class ProductSyncForm
         End If
     End Sub
 
-    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ShowHiddenCheck.CheckedChanged
         ' The caption shows the action a click would take, so it is the opposite of the current
         ' checked state.
         If ShowHiddenCheck.Checked Then
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class ProductSyncForm
         End If
     End Sub
 
-    Private Sub OnHideStatusClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnHideStatusClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
         ' Setting the caption to "BREAK" is the cancel signal read by the upload loops. Hiding the
         ' button stops a second click.
         ExportButton.Text = TranslationModule.Translate("BREAK")
@@ -444,7 +444,7 @@ Partial Public NotInheritable Class ProductSyncForm
 
     End Sub
 
-    Private Sub OnSelectTabClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSelectTabClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
 
         HelpButton.Enabled = False

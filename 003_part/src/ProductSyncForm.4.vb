@@ -1,32 +1,32 @@
 Partial Public NotInheritable Class ProductSyncForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub RunBasicSync(sender As Object, e As EventArgs)
+    Private Sub RunBasicSync(sender As Object, e As EventArgs) Handles UndoButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         UndoButton.Enabled = False
         WooCommerceSync.ClearGridAsync()
         UndoButton.Enabled = True
     End Sub
-    Private Sub RunSyncWithOverwrite(sender As Object, e As EventArgs)
+    Private Sub RunSyncWithOverwrite(sender As Object, e As EventArgs) Handles AppendLogButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         AppendLogButton.Enabled = False
         ' The two overwrite handlers differ only in this flag.
         WooCommerceSync.SetGridStateAsync(ResultGridView, True)
         AppendLogButton.Enabled = True
     End Sub
-    Private Sub RunSyncWithoutOverwrite(sender As Object, e As EventArgs)
+    Private Sub RunSyncWithoutOverwrite(sender As Object, e As EventArgs) Handles FilterButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         FilterButton.Enabled = False
         WooCommerceSync.SetGridStateAsync(ResultGridView, False)
         FilterButton.Enabled = True
     End Sub
-    Private Sub RunTermSyncWithOverwrite(sender As Object, e As EventArgs)
+    Private Sub RunTermSyncWithOverwrite(sender As Object, e As EventArgs) Handles ValidateButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         ValidateButton.Enabled = False
         WooCommerceSync.SetGridSelectionAsync(ResultGridView, True)
         ValidateButton.Enabled = True
     End Sub
-    Private Sub RunTermSyncWithoutOverwrite(sender As Object, e As EventArgs)
+    Private Sub RunTermSyncWithoutOverwrite(sender As Object, e As EventArgs) Handles ConfigButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         ConfigButton.Enabled = False
         WooCommerceSync.SetGridSelectionAsync(ResultGridView, False)
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class ProductSyncForm
             }
         Dim prodsg = Await ApiObject.Product.GetAll(AttributeLookup)
     End Sub
-    Private Sub ToggleStrikeoutFonts(sender As Object, e As EventArgs)
+    Private Sub ToggleStrikeoutFonts(sender As Object, e As EventArgs) Handles ToggleSwitch10.Toggled
         If ToggleSwitch10.Checked Then
             ' Font(name, size) always builds a Regular, point-sized font, so any bold or italic
             ' style, or a non-point unit, set on these editors is lost in both branches.
