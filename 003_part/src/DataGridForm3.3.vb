@@ -98,7 +98,7 @@ Partial Public NotInheritable Class DataGridForm3
     End Sub
 
 
-    Private Sub ToggleFindPanel(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleFindPanel(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelCheckItem.CheckedChanged
         If FindPanelCheckItem.Checked Then
             ' Both flags are set before showing so the panel opens and stays open.
             GridView1.OptionsFind.AllowFindPanel = True
@@ -112,10 +112,10 @@ Partial Public NotInheritable Class DataGridForm3
             Call GridView1.HideFindPanel()
         End If
     End Sub
-    Private Sub ToggleGroupPanel(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleGroupPanel(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GroupPanelCheckItem.CheckedChanged
         GridView1.OptionsView.ShowGroupPanel = GroupPanelCheckItem.Checked
     End Sub
-    Private Sub ToggleAutoFilterRow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleAutoFilterRow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterCheckItem.CheckedChanged
         GridView1.OptionsView.ShowAutoFilterRow = AutoFilterCheckItem.Checked
     End Sub
     Private Sub ShowPrintPreview6(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class DataGridForm3
     End Sub
 
 
-    Private Sub DrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs)
+    Private Sub DrawRowIndicator(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
         Dim view As GridView = CType(sender, GridView)
 
         ' Negative handles belong to group, filter and new-item rows, so only data rows get a
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class DataGridForm3
     Private Sub EnableViewOption(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         GridHelper.SetColumnsVisibility(GridView1, True, False, False)
     End Sub
-    Private Sub ToggleSelectionMode(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleSelectionMode(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SelectionCheckItem.CheckedChanged
         If SelectionCheckItem.Checked Then
             SelectionCheckItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             GridView1.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class DataGridForm3
             GridView1.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CellSelect
         End If
     End Sub
-    Private Sub ToggleMultiSelect(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleMultiSelect(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectCheckItem.CheckedChanged
         GridView1.OptionsSelection.MultiSelect = MultiSelectCheckItem.Checked
     End Sub
     ''' <summary>
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class DataGridForm3
             HideLoadingOverlay(_overlayHandle)
         End Try
     End Sub
-    Private Sub ToggleColumnAutoWidth(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleColumnAutoWidth(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoWidthCheckItem.CheckedChanged
         GridView1.OptionsView.ColumnAutoWidth = AutoWidthCheckItem.Checked
     End Sub
 
@@ -224,7 +224,7 @@ Partial Public NotInheritable Class DataGridForm3
         Catch
         End Try
     End Sub
-    Private Sub ToggleFooter(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleFooter(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FooterCheckItem.CheckedChanged
         GridView1.OptionsView.ShowFooter = FooterCheckItem.Checked
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class DataGridForm3
         Call FormLauncher.OpenGridForm(Me, Nothing, Nothing, String.Empty)
     End Sub
 
-    Private Sub OnRowDoubleClick(sender As Object, e As EventArgs)
+    Private Sub OnRowDoubleClick(sender As Object, e As EventArgs) Handles GridView1.DoubleClick
         Call OpenSelectedRecord(Nothing, Nothing)
     End Sub
 
