@@ -91,7 +91,7 @@ Partial Public Class SettingsForm2
         CommentTextEdit.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1142272461), CommentTextEdit.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
     End Sub
 
-    Private Sub PopulateLookupColumnsOnOpening(sender As Object, e As CancelEventArgs)
+    Private Sub PopulateLookupColumnsOnOpening(sender As Object, e As CancelEventArgs) Handles ServerSearchLookUp.QueryPopUp
         Try
             ' Builds the view's columns from the bound data each time the popup opens.
             DirectCast(ServerSearchLookUp.Properties, RepositoryItemGridLookUpEditBase).PopulateViewColumns()

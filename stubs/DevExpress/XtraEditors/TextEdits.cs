@@ -397,6 +397,8 @@ namespace DevExpress.XtraEditors
 
         public event EventHandler Popup;
         public event CloseUpEventHandler CloseUp;
+        // Raised before the drop-down opens; setting Cancel keeps it closed.
+        public event CancelEventHandler QueryPopUp;
 
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemPopupBase(); }
         public new RepositoryItemPopupBase Properties { get { return (RepositoryItemPopupBase)base.Properties; } }
@@ -415,6 +417,9 @@ namespace DevExpress.XtraEditors
         public virtual void ShowPopup()
         {
             if (IsPopupOpen || !Enabled || (ReadOnly && !Properties.AllowDropDownWhenReadOnly)) return;
+            var query = new CancelEventArgs();
+            QueryPopUp?.Invoke(this, query);
+            if (query.Cancel) return;
             var content = CreatePopupControl();
             if (content == null) return;
             if (Properties.PopupFormWidth > 0) content.Width = Properties.PopupFormWidth;
