@@ -134,7 +134,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         _lookupFilterText = CType(sender, SearchLookUpEdit).Properties.View.FindFilterText
     End Sub
 
-    Private Sub OnCustomerLookupPopup(sender As Object, e As EventArgs)
+    Private Sub OnCustomerLookupPopup(sender As Object, e As EventArgs) Handles CustomerLookup.Popup
         Try
             CustomerLookup.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             CustomerLookup.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         End Try
     End Function
 
-    Private Sub OnSaveItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub OnSaveItemClick(sender As Object, e As ItemClickEventArgs) Handles SaveItem.ItemClick
         SaveAppointments(True)
     End Sub
     Private Sub SaveAppointments(closeAfterSave As Boolean)
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         End Try
     End Sub
 
-    Private Sub OnProductLookupPopup(sender As Object, e As EventArgs)
+    Private Sub OnProductLookupPopup(sender As Object, e As EventArgs) Handles ProductLookup.Popup
         Try
             ProductLookup.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             ProductLookup.Properties.View.Columns(CallerVerifier.GetString2(-1144046671)).Width = 150
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         Catch
         End Try
     End Sub
-    Private Sub OnRegionLookupPopup(sender As Object, e As EventArgs)
+    Private Sub OnRegionLookupPopup(sender As Object, e As EventArgs) Handles RegionLookup.Popup
         Try
             RegionLookup.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             RegionLookup.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         End Try
     End Sub
 
-    Private Sub OnSupplierLookupPopup(sender As Object, e As EventArgs)
+    Private Sub OnSupplierLookupPopup(sender As Object, e As EventArgs) Handles SupplierLookup.Popup
         Try
             SupplierLookup.Properties.View.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             SupplierLookup.Properties.View.Columns(CallerVerifier.GetString2(-1144102471)).Width = 150
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         End Try
     End Sub
 
-    Private Sub OnCustomerSearchClick(sender As Object, e As EventArgs)
+    Private Sub OnCustomerSearchClick(sender As Object, e As EventArgs) Handles SearchButton.Click
         Try
             Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CustomerLookup)
             Me.AddOwnedForm(selectionForm)

@@ -111,7 +111,7 @@ Partial Class AppointmentEditForm
         End Try
     End Sub
 
-    Private Sub TypeLookup_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub TypeLookup_EditValueChanged(sender As Object, e As EventArgs) Handles TypeLookup.EditValueChanged
         Try
             If GridHelper.ValidateLookUpEdit(TypeLookup, String.Empty, False, False) Then
                 ' A valid type loads its status with a scalar query keyed by the type value. Any

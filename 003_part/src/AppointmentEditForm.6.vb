@@ -17,7 +17,7 @@ Partial Public NotInheritable Class AppointmentEditForm
     Dim _deletedRows As List(Of String)
     Dim _percent, _amount As Decimal
 
-    Private Sub OnCellValueChanged(sender As Object, e As CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles MainGridView.CellValueChanged
         Try
             ' This flag makes the handler skip exactly one CellValueChanged. SetRowCellValue
             ' raises this event again, so the flag is set just before a programmatic write and
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class AppointmentEditForm
     ''' New rows start with zero prior quantity, today's date and the current time stamps.
     ''' Warehouse, supplier and job are copied from the header lookups.
     ''' </summary>
-    Private Sub OnInitNewRow(sender As Object, e As InitNewRowEventArgs)
+    Private Sub OnInitNewRow(sender As Object, e As InitNewRowEventArgs) Handles MainGridView.InitNewRow
         Try
             MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("QtyBefore"), 0)
             MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("po_tgl"), Now.Date)
@@ -192,11 +192,11 @@ Partial Public NotInheritable Class AppointmentEditForm
     ''' NoAction suppresses the grid's default error dialog. The column errors set in OnValidateRow
     ''' stay visible, and the row is not committed.
     ''' </summary>
-    Private Sub OnInvalidRowException(sender As Object, e As InvalidRowExceptionEventArgs)
+    Private Sub OnInvalidRowException(sender As Object, e As InvalidRowExceptionEventArgs) Handles MainGridView.InvalidRowException
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
     End Sub
 
-    Private Sub ConfigureLookUpColumns(sender As Object, e As EventArgs)
+    Private Sub ConfigureLookUpColumns(sender As Object, e As EventArgs) Handles MainGridView.ShownEditor
         Try
             Dim view As GridView = CType(sender, GridView)
             ' Only the IDPrd search editor is adjusted. Its columns are rebuilt from the data
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class AppointmentEditForm
     ''' Every check adds a column error and marks the row invalid. Since they all run, the user sees
     ''' every failing cell at once.
     ''' </summary>
-    Private Sub OnValidateRow(sender As Object, e As ValidateRowEventArgs)
+    Private Sub OnValidateRow(sender As Object, e As ValidateRowEventArgs) Handles MainGridView.ValidateRow
         Try
             Dim view As GridView = CType(sender, GridView)
             GridHelper.ValidateNonZeroInteger(view, "IDPrd", e)
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub OnKeyDown(sender As Object, e As KeyEventArgs) Handles MainGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             ' Any answer other than Yes aborts, including Cancel. The default button is the second
             ' one, so pressing Enter does not delete.
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class AppointmentEditForm
         End If
     End Sub
 
-    Private Sub ToggleColumnAutoWidth(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ToggleColumnAutoWidth(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowDetailsItem.CheckedChanged
         Try
             ' Column auto width follows the checked state of the menu item.
             MainGridView.OptionsView.ColumnAutoWidth = ShowDetailsItem.Checked
