@@ -376,7 +376,7 @@ Partial Public NotInheritable Class EditorForm3
         AppHelper.TogglePasswordMask(EmailText)
     End Sub
 
-    Private Sub ConfigureLookupColumns(sender As Object, e As CancelEventArgs)
+    Private Sub ConfigureLookupColumns(sender As Object, e As CancelEventArgs) Handles ItemLookUp.QueryPopUp
         Try
             ' The columns must be populated before Columns(0) is indexed. Without this the
             ' collection can be empty and the index throws.
