@@ -215,7 +215,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         f.ShowDialog()
     End Sub
 
-    Private Sub RefreshSelectionCount(sender As Object, e As EventArgs)
+    Private Sub RefreshSelectionCount(sender As Object, e As EventArgs) Handles CboGudangInternet.EditValueChanged
         Try
             Dim jmlData As Integer
             ' An empty value counts as zero. Otherwise each comma-separated entry counts once, so

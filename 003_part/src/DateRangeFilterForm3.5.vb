@@ -256,7 +256,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         pickerForm.ShowDialog()
     End Sub
 
-    Private Sub CountSelectedItems(sender As Object, e As EventArgs)
+    Private Sub CountSelectedItems(sender As Object, e As EventArgs) Handles txtEditNameMarket.EditValueChanged
         Try
             Dim itemCount As Integer
             ' Counts comma-separated entries. "A,B,C" gives 3. Empty pieces count too, so "A,,B"
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         End Try
     End Sub
 
-    Private Sub UpdateItemCountA(sender As Object, e As EventArgs)
+    Private Sub UpdateItemCountA(sender As Object, e As EventArgs) Handles txtEditCodeMarket.EditValueChanged
         Try
             ' Short holds at most 32,767. A larger count throws on assignment, the empty Catch
             ' swallows it, and the label keeps its old text.
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         End Try
     End Sub
 
-    Private Sub UpdateItemCountB(sender As Object, e As EventArgs)
+    Private Sub UpdateItemCountB(sender As Object, e As EventArgs) Handles txtEditBarcodeMarket.EditValueChanged
         Try
             ' Same counting rule and Short limit as the code and name counters.
             Dim itemCount As Short
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         End Try
     End Sub
 
-    Private Sub UpdateItemCountC(sender As Object, e As EventArgs)
+    Private Sub UpdateItemCountC(sender As Object, e As EventArgs) Handles txtEditIDMarket.EditValueChanged
         Try
             ' Same counting rule and Short limit as the other counters, applied to market IDs.
             Dim itemCount As Short

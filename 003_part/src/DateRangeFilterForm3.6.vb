@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public NotInheritable Class DateRangeFilterForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub UpdateSelectedCount(sender As Object, e As EventArgs)
+    Private Sub UpdateSelectedCount(sender As Object, e As EventArgs) Handles SelectionCheckedComboBoxEdit.EditValueChanged
         Try
             Dim selectedCount As Int16
 
@@ -30,18 +30,18 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         AttachmentPath4TextEdit.Text = AppHelper.BrowseForSaveFile(CallerVerifier.GetString2(-1144130682), AttachmentPath4TextEdit.Text)
     End Sub
 
-    Private Sub ApplyFirstCheckboxState(sender As Object, e As EventArgs)
+    Private Sub ApplyFirstCheckboxState(sender As Object, e As EventArgs) Handles FirstOptionCheckEdit.CheckedChanged
         ' Both edits follow the checkbox, so unchecking it disables them together.
         FirstOptionEdit1.Enabled = FirstOptionCheckEdit.Checked
         FirstOptionEdit2.Enabled = FirstOptionCheckEdit.Checked
     End Sub
 
-    Private Sub ApplySecondCheckboxState(sender As Object, e As EventArgs)
+    Private Sub ApplySecondCheckboxState(sender As Object, e As EventArgs) Handles SecondOptionCheckEdit.CheckedChanged
         SecondOptionEdit1.Enabled = SecondOptionCheckEdit.Checked
         SecondOptionEdit2.Enabled = SecondOptionCheckEdit.Checked
     End Sub
 
-    Private Sub UpdateCharacterCount(sender As Object, e As EventArgs)
+    Private Sub UpdateCharacterCount(sender As Object, e As EventArgs) Handles MessageMemoEdit.TextChanged
         CharacterCountLabel.Text = MessageMemoEdit.Text.Length.ToString
     End Sub
 
