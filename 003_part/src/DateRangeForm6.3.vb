@@ -89,7 +89,7 @@ Partial Public NotInheritable Class DateRangeForm6
         Frm.ShowDialog()
     End Sub
 
-    Private Sub UpdateItemCount(sender As Object, e As EventArgs)
+    Private Sub UpdateItemCount(sender As Object, e As EventArgs) Handles ContractList.EditValueChanged
         Try
             Dim CountedRows As Int32
             If ContractList.EditValue = String.Empty Then

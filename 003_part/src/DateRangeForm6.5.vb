@@ -271,7 +271,7 @@ Partial Public NotInheritable Class DateRangeForm6
         frm.ShowDialog()
     End Sub
 
-    Private Sub OnCountItemsChanged(sender As Object, e As EventArgs)
+    Private Sub OnCountItemsChanged(sender As Object, e As EventArgs) Handles StatusList.EditValueChanged
         Try
             Dim selectedCount As Integer
 
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class DateRangeForm6
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnRefreshCountLabel(sender As Object, e As EventArgs)
+    Private Sub OnRefreshCountLabel(sender As Object, e As EventArgs) Handles RegionList.EditValueChanged
         Try
             ' Int16 holds at most 32767. A larger count throws, the Catch block swallows it, and
             ' FooterLabel keeps its old text.
@@ -305,7 +305,7 @@ Partial Public NotInheritable Class DateRangeForm6
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub OnRefreshSecondCountLabel(sender As Object, e As EventArgs)
+    Private Sub OnRefreshSecondCountLabel(sender As Object, e As EventArgs) Handles ProductList.EditValueChanged
         Try
             ' Same Int16 limit and silent failure as the region counter. Past 32767, MainLabel is
             ' left unchanged.
@@ -321,14 +321,14 @@ Partial Public NotInheritable Class DateRangeForm6
         End Try
     End Sub
 
-    Private Sub OnFirstCheckChanged(sender As Object, e As EventArgs)
+    Private Sub OnFirstCheckChanged(sender As Object, e As EventArgs) Handles ShowAllCheck.CheckedChanged
         ' Enables the controls for the add-on section, which RunSync processes only while
         ' ShowAllCheck is ticked.
         OptionsGroup.Enabled = ShowAllCheck.Checked
         FilterGroup.Enabled = ShowAllCheck.Checked
     End Sub
 
-    Private Sub OnSecondCheckChanged(sender As Object, e As EventArgs)
+    Private Sub OnSecondCheckChanged(sender As Object, e As EventArgs) Handles ExportCheck.CheckedChanged
         ' Enables the controls for the box section, which RunSync processes only while ExportCheck
         ' is ticked.
         ActionGroup.Enabled = ExportCheck.Checked
