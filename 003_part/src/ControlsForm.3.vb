@@ -203,7 +203,7 @@ Partial Public NotInheritable Class ControlsForm
         Me.AddOwnedForm(selectionForm)
         selectionForm.ShowDialog()
     End Sub
-    Private Sub UpdateSelectionCount(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateSelectionCount(ByVal sender As Object, ByVal e As EventArgs) Handles CheckedComboBoxEdit18.EditValueChanged
         Try
             Dim count As Integer
             If CheckedComboBoxEdit18.EditValue = String.Empty Then

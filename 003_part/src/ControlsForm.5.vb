@@ -259,7 +259,7 @@ Partial Public NotInheritable Class ControlsForm
         Proses.ShowDialog()
     End Sub
 
-    Private Sub UpdateSelectionCount2(sender As Object, e As EventArgs)
+    Private Sub UpdateSelectionCount2(sender As Object, e As EventArgs) Handles CheckedComboBoxEdit32.EditValueChanged
         Try
             Dim FileCount As Integer
             ' The count is the number of comma-separated entries, so "a,b,c" gives 3. An empty
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class ControlsForm
         End Try
     End Sub
 
-    Private Sub UpdateFirstItemCount(sender As Object, e As EventArgs)
+    Private Sub UpdateFirstItemCount(sender As Object, e As EventArgs) Handles CheckedComboBoxEdit34.EditValueChanged
         Try
             Dim FileCount As Int16
             ' Same counting rule as UpdateSelectionCount2, but held in an Int16 and not stored.
@@ -284,7 +284,7 @@ Partial Public NotInheritable Class ControlsForm
         End Try
     End Sub
 
-    Private Sub UpdateSecondItemCount(sender As Object, e As EventArgs)
+    Private Sub UpdateSecondItemCount(sender As Object, e As EventArgs) Handles CheckedComboBoxEdit27.EditValueChanged
         Try
             Dim FileCount As Int16
             If CheckedComboBoxEdit27.EditValue = String.Empty Then FileCount = 0 Else FileCount = CheckedComboBoxEdit27.EditValue.ToString.Split(","c).Length
@@ -294,7 +294,7 @@ Partial Public NotInheritable Class ControlsForm
         End Try
     End Sub
 
-    Private Sub UpdateThirdItemCount(sender As Object, e As EventArgs)
+    Private Sub UpdateThirdItemCount(sender As Object, e As EventArgs) Handles CheckedComboBoxEdit29.EditValueChanged
         Try
             Dim FileCount As Int16
             If CheckedComboBoxEdit29.EditValue = String.Empty Then FileCount = 0 Else FileCount = CheckedComboBoxEdit29.EditValue.ToString.Split(","c).Length

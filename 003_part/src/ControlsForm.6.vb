@@ -6,7 +6,7 @@ Partial Public NotInheritable Class ControlsForm
     Friend WithEvents AvailablePalletsEdit As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents SecondAttachmentEdit As DevExpress.XtraEditors.TextEdit
 
-    Private Sub UpdateRecipientCount(sender As Object, e As EventArgs)
+    Private Sub UpdateRecipientCount(sender As Object, e As EventArgs) Handles AvailablePalletsEdit.EditValueChanged
         Try
             Dim bulunan As Int16
             If AvailablePalletsEdit.EditValue = String.Empty Then
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class ControlsForm
         GroupControl35.Enabled = CheckEdit53.Checked
     End Sub
 
-    Private Sub UpdateCharCount(sender As Object, e As EventArgs)
+    Private Sub UpdateCharCount(sender As Object, e As EventArgs) Handles TextEdit44.TextChanged
         Label55.Text = TextEdit44.Text.Length.ToString()
 
     End Sub
