@@ -178,7 +178,7 @@ Partial Public NotInheritable Class DataEditorForm
         End Try
     End Sub
 
-    Private Async Sub RunSubmitTypeTwoAsync(sender As Object, e As EventArgs)
+    Private Async Sub RunSubmitTypeTwoAsync(sender As Object, e As EventArgs) Handles SubmitTypeTwoButton.Click
         ' The button stays disabled while the request is awaited, so a second click cannot start
         ' another submit. Finally re-enables it on success and on failure.
         Me.SubmitTypeTwoButton.Enabled = False
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class DataEditorForm
         End Try
     End Sub
 
-    Private Async Sub RunSubmitTypeOneAsync(sender As Object, e As EventArgs)
+    Private Async Sub RunSubmitTypeOneAsync(sender As Object, e As EventArgs) Handles SubmitTypeOneButton.Click
         Me.SubmitTypeOneButton.Enabled = False
         Dim result As Boolean = False
         Try
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class DataEditorForm
         End Try
     End Sub
 
-    Private Async Sub RunLoadTableAsync(sender As Object, e As EventArgs)
+    Private Async Sub RunLoadTableAsync(sender As Object, e As EventArgs) Handles LoadTableButton.Click
         Me.LoadTableButton.Enabled = False
         Dim loaded As Boolean = False
         Try
@@ -309,7 +309,7 @@ Partial Public NotInheritable Class DataEditorForm
         End Try
     End Sub
 
-    Private Sub UpdateCheckText(sender As Object, e As EventArgs)
+    Private Sub UpdateCheckText(sender As Object, e As EventArgs) Handles ToggleCheckEdit.CheckedChanged
         ' The caption follows the check state on every change.
         Me.ToggleCheckEdit.Text = IIf(Me.ToggleCheckEdit.Checked, CallerVerifier.GetString2(-1144016164), CallerVerifier.GetString2(-1142087624))
     End Sub

@@ -52,7 +52,7 @@ Partial Class DataEditorForm
         End Try
     End Sub
 
-    Private Async Sub RunLoadFormAsync(sender As Object, e As EventArgs)
+    Private Async Sub RunLoadFormAsync(sender As Object, e As EventArgs) Handles btnSubmit.Click
         ' A rate that differs from the default is sent only after the user accepts resetting it to
         ' the default; No or Cancel stops the submit.
         If txtRate.EditValue <> txtDefaultRate.EditValue Then
