@@ -235,7 +235,7 @@ Partial Public NotInheritable Class ReportFilterForm4
         selectionForm.ShowDialog()
     End Sub
 
-    Private Sub OnSelectedCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectedCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterCombo.EditValueChanged
         Try
             ' The count is the number of comma-separated values, so "a,b,c" gives 3. An empty
             ' value gives 0, not 1.

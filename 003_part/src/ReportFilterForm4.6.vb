@@ -234,7 +234,7 @@ Partial Public NotInheritable Class ReportFilterForm4
         vag.ShowDialog()
     End Sub
 
-    Private Sub CountSelectedItems(sender As Object, e As EventArgs)
+    Private Sub CountSelectedItems(sender As Object, e As EventArgs) Handles CompanyCodesEdit.EditValueChanged
         Try
             Dim ase As Integer
             ' Under late binding, a Nothing EditValue also compares equal to an empty string, so
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class ReportFilterForm4
         End Try
     End Sub
 
-    Private Sub CountSecondEditorItems(sender As Object, e As EventArgs)
+    Private Sub CountSecondEditorItems(sender As Object, e As EventArgs) Handles ModeCombo.EditValueChanged
         Try
             ' Int16 holds up to 32767. A larger count throws, the exception is caught, and the
             ' label stays unchanged.
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class ReportFilterForm4
         End Try
     End Sub
 
-    Private Sub CountThirdEditorItems(sender As Object, e As EventArgs)
+    Private Sub CountThirdEditorItems(sender As Object, e As EventArgs) Handles RichTextEdit12.EditValueChanged
         Try
             Dim ase As Int16
             If RichTextEdit12.EditValue = String.Empty Then
@@ -286,7 +286,7 @@ Partial Public NotInheritable Class ReportFilterForm4
         End Try
     End Sub
 
-    Private Sub CountFourthEditorItems(sender As Object, e As EventArgs)
+    Private Sub CountFourthEditorItems(sender As Object, e As EventArgs) Handles cbCode_06.EditValueChanged
         Try
             Dim ase As Int16
             If cbCode_06.EditValue = String.Empty Then

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ReportFilterForm4
     ''' Shows how many record numbers are in the comma-separated recipient value. Errors are
     ''' swallowed, so the label keeps its previous text.
     ''' </summary>
-    Private Sub OnRecipientsChanged(sender As Object, e As EventArgs)
+    Private Sub OnRecipientsChanged(sender As Object, e As EventArgs) Handles GeneralOptionsCombo.EditValueChanged
         Try
             Dim NoZPGroup As Object = GeneralOptionsCombo.EditValue
             ' VB treats Nothing as equal to String.Empty, so an unset value counts as 0.
@@ -24,12 +24,12 @@ Partial Public NotInheritable Class ReportFilterForm4
         End Try
     End Sub
 
-    Private Sub OnOptionToggled(sender As Object, e As EventArgs)
+    Private Sub OnOptionToggled(sender As Object, e As EventArgs) Handles AutoStartCheck.CheckedChanged
         OptionsGroup.Enabled = AutoStartCheck.Checked
         OptionsPanel.Enabled = AutoStartCheck.Checked
     End Sub
 
-    Private Sub OnSecondOptionToggled(sender As Object, e As EventArgs)
+    Private Sub OnSecondOptionToggled(sender As Object, e As EventArgs) Handles AdvancedCheck.CheckedChanged
         AdvancedGroup.Enabled = AdvancedCheck.Checked
     End Sub
 

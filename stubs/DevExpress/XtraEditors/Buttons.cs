@@ -259,8 +259,12 @@ namespace DevExpress.XtraEditors
             var state = CheckState;
             if (state == lastState) return;
             lastState = state;
-            CheckStateChanged?.Invoke(this, EventArgs.Empty);
-            CheckedChanged?.Invoke(this, EventArgs.Empty);
+            // As EditValueChanged: the designer's values (BeginInit..EndInit) raise no events.
+            if (!Properties.IsLoading)
+            {
+                CheckStateChanged?.Invoke(this, EventArgs.Empty);
+                CheckedChanged?.Invoke(this, EventArgs.Empty);
+            }
             UncheckRadioGroup();
         }
 
