@@ -89,7 +89,7 @@ Partial Public NotInheritable Class CodeGridForm2
         End Try
     End Sub
 
-    Private Sub OnSelectionChanged(ByVal aa As Object, ByVal as1 As System.EventArgs)
+    Private Sub OnSelectionChanged(ByVal aa As Object, ByVal as1 As System.EventArgs) Handles LookupOne.EditValueChanged
         Try
             If GridHelper.ValidateLookUpEdit(LookupOne, String.Empty, False, False) Then
                 CalculateLine()

@@ -118,7 +118,7 @@ Partial Public NotInheritable Class CodeGridForm2
         End Try
     End Sub
 
-    Private Sub OnRateEditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRateEditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpinOne.EditValueChanged
         Try
             RecalculateAmounts(AppHelper.ParseRoundedDecimal(SpinOne.EditValue, 8))
             CalculateSubtotals()
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class CodeGridForm2
         End Try
     End Sub
 
-    Private Sub HandleCellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub HandleCellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles DataGridView.CellValueChanged
         Try
             If _isDirty Then
                 _isDirty = False : Return
