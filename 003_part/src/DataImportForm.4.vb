@@ -110,7 +110,7 @@ Partial Public NotInheritable Class DataImportForm
         End Try
     End Sub
 
-    Private Sub DrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
+    Private Sub DrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles FileGridView.CustomDrawRowIndicator
 
         Dim view As GridView = CType(sender, GridView)
         ' Row numbers are shown from 1. Negative handles, which are not data rows, keep their

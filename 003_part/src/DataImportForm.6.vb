@@ -556,7 +556,7 @@ Partial Public NotInheritable Class DataImportForm
         End Try
     End Sub
 
-    Private Sub OnReportCompareClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnReportCompareClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ConnectBarItem.ItemClick
         StartTime = Now
         WaitPanel.Visible = True
         LoadProgress.Visible = True
@@ -581,7 +581,7 @@ Partial Public NotInheritable Class DataImportForm
         End Try
     End Sub
 
-    Private Sub OnCompareClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnCompareClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearPasswordBarItem.ItemClick
         StartTime = Now
 
         Try

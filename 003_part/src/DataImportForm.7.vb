@@ -51,7 +51,7 @@ Partial Public NotInheritable Class DataImportForm
     ''' insert scripts for the shared columns and runs them against the file. On every exit,
     ''' including early returns, the Finally block re-enables ConnectButton and hides the wait panel.
     ''' </summary>
-    Private Sub RunImport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RunImport(ByVal sender As Object, ByVal e As EventArgs) Handles ConnectButton.Click
         Try
             If Not File.Exists(PathBox.Text) Then
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142537450) & PathBox.Text, FileGridView, Nothing, String.Empty, False)
