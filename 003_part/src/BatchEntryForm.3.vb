@@ -106,7 +106,7 @@ Partial Public NotInheritable Class BatchEntryForm
     End Sub
 
     '############################################################################# automazioni ###################################################################
-    Private Sub HandleSelectionChanged(sender As Object, e As EventArgs)
+    Private Sub HandleSelectionChanged(sender As Object, e As EventArgs) Handles H_Ditta_codice.EditValueChanged
         Try
             ' Any exception here is swallowed, so a failed refresh leaves the fields as they were.
             If GridHelper.ValidateLookUpEdit(H_Ditta_codice, String.Empty, False, False) Then

@@ -181,7 +181,7 @@ Partial NotInheritable Class BatchEntryForm
 
     End Sub
 
-    Private Sub OnRateEditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRateEditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ob_ContP.EditValueChanged
         Try
             ' Scaling runs before CalculateLineAmounts.
             ScaleRowValues(AppHelper.ParseRoundedDecimal(ob_ContP.EditValue, 8))
@@ -230,7 +230,7 @@ Partial NotInheritable Class BatchEntryForm
 
     End Sub
 
-    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles grdSPrice.CellValueChanged
 
         Try
             ' Skipping here stops the three writes in RecalculateRow from re-entering the
