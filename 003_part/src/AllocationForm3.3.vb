@@ -48,7 +48,7 @@ Partial Public NotInheritable Class AllocationForm3
     ''' IgnoreEditChange is a one-shot flag. The first event that sees it set clears it and returns,
     ''' so a programmatic rate assignment in LoadEditors does not recalculate the rows again.
     ''' </summary>
-    Private Sub OnEditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpinBox27.EditValueChanged
         If IgnoreEditChange = True Then
             IgnoreEditChange = False
             Exit Sub
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class AllocationForm3
     ''' Uses the same one-shot flag pattern as OnEditValueChanged, guarded by IgnoreAmountChange in
     ''' LoadEditors.
     ''' </summary>
-    Private Sub OnAmountEditChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountEditChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpinBox25.EditValueChanged
         If IgnoreAmountChange = True Then
             IgnoreAmountChange = False
             Exit Sub
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class AllocationForm3
     ''' Each tab's data is loaded only when that tab is shown. Errors are swallowed so switching
     ''' tabs never fails.
     ''' </summary>
-    Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    Private Sub OnTabPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles TabControl01.SelectedPageChanged
         Try
             If e.Page Is TabPage12 Then
                 RefreshDetails()
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class AllocationForm3
     ''' The marker is compared against translated text, so highlighting follows the current UI
     ''' language.
     ''' </summary>
-    Private Sub OnRowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub OnRowCellStyle(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView33.RowCellStyle
         Try
             If e.Column.FieldName = CallerVerifier.GetString2(-1144211503) Then
                 Dim view As DevExpress.XtraGrid.Views.Grid.GridView = sender
