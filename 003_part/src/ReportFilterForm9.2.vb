@@ -348,7 +348,7 @@ Partial Public NotInheritable Class ReportFilterForm9
 	''' Counts the checked items by splitting EditValue on commas, so "a, b, c" gives 3. An empty or
 	''' Nothing value counts as 0.
 	''' </summary>
-	Private Sub OnCheckListChanged(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub OnCheckListChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ChoiceList18.EditValueChanged
 		Try
 			Dim checkedCount As Integer
 

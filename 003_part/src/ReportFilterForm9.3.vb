@@ -9,7 +9,7 @@ Partial Public NotInheritable Class ReportFilterForm9
     ''' two and OptionCheck53 the last two. Warnings for skipped records collect in _errorText and
     ''' end up in NotesField22.
     ''' </summary>
-    Private Sub ExportClick(sender As Object, e As EventArgs)
+    Private Sub ExportClick(sender As Object, e As EventArgs) Handles ActionButton15.Click
 
         ' The button stays disabled for the whole run because Application.DoEvents inside the
         ' loops lets queued clicks through, and a second click would start another export over the

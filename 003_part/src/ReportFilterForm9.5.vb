@@ -237,7 +237,7 @@ Partial Class ReportFilterForm9
         pickerForm.ShowDialog()
     End Sub
 
-    Private Sub UpdateSelectionCount(sender As Object, e As EventArgs)
+    Private Sub UpdateSelectionCount(sender As Object, e As EventArgs) Handles ChoiceList32.EditValueChanged
         Try
             Dim count As Integer
             ' An empty edit value counts as 0. Otherwise the count is the number of
@@ -257,7 +257,7 @@ Partial Class ReportFilterForm9
         End Try
     End Sub
 
-    Private Sub UpdateSecondaryCount(sender As Object, e As EventArgs)
+    Private Sub UpdateSecondaryCount(sender As Object, e As EventArgs) Handles ChoiceList34.EditValueChanged
         Try
             Dim count As Short
             If ChoiceList34.EditValue = String.Empty Then
@@ -272,7 +272,7 @@ Partial Class ReportFilterForm9
         End Try
     End Sub
 
-    Private Sub UpdateTertiaryCount(sender As Object, e As EventArgs)
+    Private Sub UpdateTertiaryCount(sender As Object, e As EventArgs) Handles ChoiceList27.EditValueChanged
         Try
             Dim count As Short
             If ChoiceList27.EditValue = String.Empty Then
@@ -285,7 +285,7 @@ Partial Class ReportFilterForm9
         End Try
     End Sub
 
-    Private Sub UpdateQuaternaryCount(sender As Object, e As EventArgs)
+    Private Sub UpdateQuaternaryCount(sender As Object, e As EventArgs) Handles ChoiceList29.EditValueChanged
         Try
             Dim count As Short
             If ChoiceList29.EditValue = String.Empty Then
