@@ -243,7 +243,7 @@ Partial Public NotInheritable Class BatchFilterForm
         End Try
     End Sub
 
-    Private Sub OnRunSummaryReportClicked(sender As Object, e As EventArgs)
+    Private Sub OnRunSummaryReportClicked(sender As Object, e As EventArgs) Handles ActionButton16.Click
         Try
 
             ' These are the same preconditions checked on load. They are checked again because a
