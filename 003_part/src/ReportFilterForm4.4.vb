@@ -9,7 +9,7 @@ Partial Public NotInheritable Class ReportFilterForm4
     ''' left area on and AdvancedCheck the right one. A row that fails a check is not written; a
     ''' message for it is appended to _defaultFilter, and NotesMemo shows that text at the end.
     ''' </summary>
-    Private Sub ExportRecords(sender As Object, e As EventArgs)
+    Private Sub ExportRecords(sender As Object, e As EventArgs) Handles StopButton.Click
         ' Disabled for the whole run. The outermost Finally turns it back on on every path,
         ' including the early Exit Sub after a failed load or sync.
         StopButton.Enabled = False
