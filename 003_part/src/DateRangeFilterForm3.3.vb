@@ -1,7 +1,7 @@
 Partial Public Class DateRangeFilterForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ExportRecords(sender As Object, e As EventArgs)
+    Private Sub ExportRecords(sender As Object, e As EventArgs) Handles SxEToolStripMenuItem.Click
         ' The menu item stays disabled for the whole run because the loops call
         ' Application.DoEvents. Without this, the menu could start a second export while these
         ' files are open. The outer Finally turns it back on on every exit.
