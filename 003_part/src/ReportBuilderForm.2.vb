@@ -177,7 +177,7 @@ Partial Public NotInheritable Class ReportBuilderForm
         fSelection.ShowDialog()
     End Sub
 
-    Private Sub RefreshTagCount(sender As Object, e As EventArgs)
+    Private Sub RefreshTagCount(sender As Object, e As EventArgs) Handles GroupSelector.EditValueChanged
         Try
             Dim cou As Integer
             ' An empty value is counted as zero, because splitting an empty string would still

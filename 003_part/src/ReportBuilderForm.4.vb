@@ -274,7 +274,7 @@ Partial Public NotInheritable Class ReportBuilderForm
 
     End Sub
 
-    Private Sub CountSelectedItems(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CountSelectedItems(ByVal sender As Object, ByVal e As EventArgs) Handles FilePicker.EditValueChanged
         Try
             Dim Count As Integer
             ' In Visual Basic, Nothing compared with String.Empty is True, so an unset editor also
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class ReportBuilderForm
     End Sub
 
 
-    Private Sub CountFirstItems(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CountFirstItems(ByVal sender As Object, ByVal e As EventArgs) Handles ExcludeSelector.EditValueChanged
         Try
             ' Short holds up to 32767. A larger split count throws inside the Try, and the label
             ' keeps its previous text.
@@ -316,7 +316,7 @@ Partial Public NotInheritable Class ReportBuilderForm
 
     End Sub
 
-    Private Sub CountSecondItems(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CountSecondItems(ByVal sender As Object, ByVal e As EventArgs) Handles PageSelector.EditValueChanged
         Try
             ' Short holds up to 32767. A larger split count throws inside the Try, and the label
             ' keeps its previous text.
@@ -338,7 +338,7 @@ Partial Public NotInheritable Class ReportBuilderForm
 
     End Sub
 
-    Private Sub SyncEnabledState(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncEnabledState(ByVal sender As Object, ByVal e As EventArgs) Handles ProxyCheck.CheckedChanged
 
         ' The proxy group is editable only while its checkbox is ticked, which is also the
         ' condition for the first import section.
