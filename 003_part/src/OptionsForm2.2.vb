@@ -138,7 +138,7 @@ Partial Public NotInheritable Class OptionsForm2
     Private Sub ResetSiteUrl(sender As Object, e As System.EventArgs)
         TextEdit01.Text = ("/vyrobkovy/vyrobkovy")
     End Sub
-    Private Sub OnUploadSftpClick(sender As Object, e As System.EventArgs)
+    Private Sub OnUploadSftpClick(sender As Object, e As System.EventArgs) Handles ConfirmButton.Click
         Try
             ' The button is re-enabled in Finally. SftpUploadFiles reports its own errors, and the
             ' empty Catch swallows anything else.
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class OptionsForm2
         End Try
     End Function
     '-------------------------
-    Private Sub ToggleSecondaryFieldEnabled(sender As Object, e As System.EventArgs)
+    Private Sub ToggleSecondaryFieldEnabled(sender As Object, e As System.EventArgs) Handles ThemeChoice.EditValueChanged
         ' The fingerprint field is only read for SFTP, so it is disabled whenever plain FTP is
         ' chosen.
         If ThemeChoice.EditValue = 1 Then
@@ -269,7 +269,7 @@ Partial Public NotInheritable Class OptionsForm2
             ServerText.Enabled = True
         End If
     End Sub
-    Private Async Sub OnLoadCategoriesClick(sender As Object, e As System.EventArgs)
+    Private Async Sub OnLoadCategoriesClick(sender As Object, e As System.EventArgs) Handles SimpleButton09.Click
         Try
             ' The button stays disabled while the request is awaited and is re-enabled in Finally,
             ' so repeated clicks cannot start parallel requests.
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class OptionsForm2
 
     End Sub
 
-    Private Sub UpdateCheckBoxText(sender As Object, e As System.EventArgs)
+    Private Sub UpdateCheckBoxText(sender As Object, e As System.EventArgs) Handles CheckEdit22.CheckedChanged
         If CheckEdit22.Checked = False Then
             CheckEdit22.Text = "Možno spojazdniť"
         Else
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class OptionsForm2
             formular.Show()
         End If
     End Sub
-    Private Sub ToggleCredentialFields(sender As Object, e As System.EventArgs)
+    Private Sub ToggleCredentialFields(sender As Object, e As System.EventArgs) Handles CheckEdit22.CheckedChanged
         ' Toggling the checkbox overwrites whatever the user typed in TextEdit05 and TextEdit06.
         If CheckEdit22.Checked = False Then
             TextEdit06.Text = "VŠETKO V CENÁCH JE S DPH"
