@@ -21,7 +21,7 @@ Partial Public NotInheritable Class ContactEditForm
         End If
     End Sub
 
-    Private Sub OnCardPaymentClick(sender As Object, e As EventArgs)
+    Private Sub OnCardPaymentClick(sender As Object, e As EventArgs) Handles SimpleButton10.Click
         Try
             SubmitPaymentAsync(2, SimpleButton10, TextEdit14)
         Catch ex As Exception
@@ -30,7 +30,7 @@ Partial Public NotInheritable Class ContactEditForm
 
     End Sub
 
-    Private Sub OnCashPaymentClick(sender As Object, e As EventArgs)
+    Private Sub OnCashPaymentClick(sender As Object, e As EventArgs) Handles SimpleButton9.Click
         Try
             SubmitPaymentAsync(1, SimpleButton9, TextEdit13)
         Catch ex As Exception
