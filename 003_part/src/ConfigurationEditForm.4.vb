@@ -330,7 +330,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
     ''' UpdateStatusIcon must run first, because CheckDuplicateCode treats an empty tooltip as a
     ''' valid tax number and reads the tooltip that call has just set.
     ''' </summary>
-    Private Sub HandleTextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TaxNumberTextEdit.TextChanged
         UpdateStatusIcon()
         CheckDuplicateCode()
     End Sub
