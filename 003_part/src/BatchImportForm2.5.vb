@@ -449,7 +449,7 @@ Partial Public NotInheritable Class BatchImportForm2
 
     End Sub
 
-    Private Sub OnItemsGridKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnItemsGridKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ItemsGrid.KeyDown
         ' The Delete key uses the same routine as the delete command, so both remove the same
         ' selected rows.
         If e.KeyCode = Keys.Delete Then GridHelper.DeleteSelectedRows(Me.ItemsGridView)
