@@ -409,7 +409,7 @@ Partial Public NotInheritable Class ConfigurationForm2
     ''' Handler for any editor shown in the grid. It acts only on the free-text column when its
     ''' editor is a SearchLookUpEdit.
     ''' </summary>
-    Private Sub ConfigureSearchEditorOnShown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConfigureSearchEditorOnShown(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstGridView.ShownEditor
         Try
             Dim View As DevExpress.XtraGrid.Views.Grid.GridView = sender
 

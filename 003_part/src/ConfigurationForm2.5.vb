@@ -23,7 +23,7 @@ Partial Public NotInheritable Class ConfigurationForm2
     ''' <summary>
     ''' Deletes the selected rows of ThirdGridView.
     ''' </summary>
-    Private Sub ConfirmAndDeleteSecondOnKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub ConfirmAndDeleteSecondOnKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ThirdGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
                 Return
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ConfigurationForm2
     ''' <summary>
     ''' Same confirmation as the other grids, but deletes from FourthGridView.
     ''' </summary>
-    Private Sub ConfirmAndDeleteThirdOnKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub ConfirmAndDeleteThirdOnKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles FourthGridView.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
                 Return
