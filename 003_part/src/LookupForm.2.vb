@@ -168,7 +168,7 @@ Partial Public NotInheritable Class LookupForm
         End Try
     End Function
 
-    Private Sub HandleSaveClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HandleSaveClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
         Try
             ' The button stays disabled while saving to stop a second click. Finally enables it
             ' again on every exit path, including the early Exit Sub.
