@@ -94,7 +94,7 @@ Partial Public NotInheritable Class SettingsForm8
             TitleEdit.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144197401), TitleEdit.Text, False, CallerVerifier.GetString2(-1144197463), String.Empty)
         Catch : End Try
     End Sub
-    Private Sub RefreshPreviewImage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RefreshPreviewImage(ByVal sender As Object, ByVal e As EventArgs) Handles TitleEdit.TextChanged
         ' File.Exists returns False for an empty or malformed path, so such text clears the
         ' preview instead of throwing.
         If System.IO.File.Exists(TitleEdit.Text) Then
