@@ -139,7 +139,7 @@ Partial Public NotInheritable Class EditorForm2
         End Try
     End Sub
 
-    Private Sub UpdatePreviewImage(sender As Object, e As EventArgs)
+    Private Sub UpdatePreviewImage(sender As Object, e As EventArgs) Handles TextEdit_FajlElerese.TextChanged
         If IO.File.Exists(TextEdit_FajlElerese.Text) Then
             ' Bitmap.FromFile keeps the file open for as long as the image is in use. A path that
             ' does not exist clears the preview instead.
