@@ -313,7 +313,7 @@ Partial Public NotInheritable Class BatchProcessForm
         StartDateEdit.Visible = visible
     End Sub
 
-    Private Sub OnToggleVisibility(obj As Object, e As EventArgs)
+    Private Sub OnToggleVisibility(obj As Object, e As EventArgs) Handles EnableCheck.CheckedChanged
         SetButtonsVisible(Not EnableCheck.Checked)
     End Sub
 
