@@ -204,7 +204,7 @@ Public NotInheritable Class GridSelectionForm
     Private Sub Popupcmb_Click1(sender As Object, e As ItemClickEventArgs) Handles MenuPic.CheckedChanged
         GridView1.OptionsView.ShowAutoFilterRow = MenuPic.Checked
     End Sub
-    Private Sub MyCustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub MyCustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
         ' Negative handles are group and filter rows and keep their default text. Data rows are
         ' numbered from 1, so handle 0 shows "1".
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
