@@ -164,7 +164,7 @@ Public NotInheritable Class CheckedRowsForm
         DataView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
-    Private Sub DataView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub DataView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles DataView.CustomDrawRowIndicator
         Dim view = DirectCast(sender, GridView)
 
         ' Negative handles are group and special rows; only data rows get a number, shown 1-based.
@@ -241,7 +241,7 @@ Public NotInheritable Class CheckedRowsForm
         End Try
     End Function
 
-    Private Sub CheckedRowsForm_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub CheckedRowsForm_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' Return is ignored here and only Escape closes the form.
         If e.KeyChar = Chr(Keys.Return) Then
             Return

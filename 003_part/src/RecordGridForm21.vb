@@ -175,7 +175,7 @@ Public NotInheritable Class RecordGridForm21
 
 #Region "Right Click Event"
     ' -- Draws the row numbers in the row indicator.
-    Private Sub gridView1_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
+    Private Sub gridView1_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles DataGridView.CustomDrawRowIndicator
         ' -- Get the GridView
         Dim View As GridView = DirectCast(sender, GridView)
 
@@ -262,7 +262,7 @@ Public NotInheritable Class RecordGridForm21
 
 #Region "Fire Event"
     ' -- Handles a key press while the form has focus.
-    Private Sub form_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub form_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter is consumed without action, and Escape closes the form.
         If e.KeyChar = Chr(Keys.Enter) Then
             Exit Sub

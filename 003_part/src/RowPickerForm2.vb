@@ -240,7 +240,7 @@ Public Class RowPickerForm2
     ''' <summary>
     ''' Row handle 0 is numbered 1. Group rows have negative handles and keep their default text.
     ''' </summary>
-    Private Sub GridView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub GridView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles GridView.CustomDrawRowIndicator
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
@@ -409,7 +409,7 @@ Public Class RowPickerForm2
     ''' <summary>
     ''' Enter selects and closes, and Escape closes without returning anything.
     ''' </summary>
-    Private Sub RowPickerForm2_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub RowPickerForm2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         If e.KeyChar = Chr(13) Then
             SelectAndCloseItem_ItemClick(Nothing, Nothing)
         ElseIf e.KeyChar = Chr(27) Then

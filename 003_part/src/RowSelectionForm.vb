@@ -191,7 +191,7 @@ Public NotInheritable Class RowSelectionForm
         GridView1.OptionsView.ShowAutoFilterRow = BarCheckItem5.Checked
     End Sub
 
-    Private Sub GridView1_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+    Private Sub GridView1_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
         ' Row handles are zero-based, so handle 0 shows as 1. Negative handles, such as the auto
         ' filter row, are left alone.
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
@@ -310,7 +310,7 @@ Public NotInheritable Class RowSelectionForm
         Me.Close()
     End Sub
 
-    Private Sub sel_mag_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub sel_mag_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             BarButtonItem9_ItemClick(Nothing, Nothing)
         ElseIf e.KeyChar = ChrW(Keys.Escape) Then
