@@ -132,7 +132,7 @@ Partial Public NotInheritable Class BatchPostingForm
         StartDate.Visible = status
     End Sub
 
-    Private Sub OnCheckBoxToggled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheckBoxToggled(ByVal sender As Object, ByVal e As EventArgs) Handles EnableCheck.CheckedChanged
         SetEditorsVisible(Not EnableCheck.Checked)
     End Sub
 

@@ -90,7 +90,7 @@ Public NotInheritable Class GridViewerForm
         Me.GridView1.OptionsView.ShowAutoFilterRow = MenuFilterRow.Checked
     End Sub
 
-    Private Sub GridView1_RowIndicatorCustomDrawEvent(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs)
+    Private Sub GridView1_RowIndicatorCustomDrawEvent(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
 
         Dim view As GridView = DirectCast(sender, GridView)
         ' Row handles start at 0, so 1 is added; negative handles are not data rows and keep their
