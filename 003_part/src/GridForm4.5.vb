@@ -100,7 +100,7 @@ Partial Public NotInheritable Class GridForm4
         ' column ahead of it changes which column the editor opens on.
         DataView.ShowFilterEditor(DataView.Columns(1))
     End Sub
-    Private Sub HandleRefreshItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HandleRefreshItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
 
         ShowFocusedRowDialog(Nothing, Nothing)
 
