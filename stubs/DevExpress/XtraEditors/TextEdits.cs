@@ -250,7 +250,8 @@ namespace DevExpress.XtraEditors
         {
             var m = Properties.Mask;
             bool ok = true;
-            if (m.IsActive && !showingNull)
+            // Text that is the value's own text (nothing typed) leaves the value as it is.
+            if (m.IsActive && !showingNull && Box.Text != FormatValue(EditValue, true) && Box.Text != FormatValue(EditValue, false))
             {
                 if (m.TryParse(Box.Text, out object v)) SetEditValue(NullValue(v));
                 else { ok = false; if (m.BeepOnError) System.Media.SystemSounds.Beep.Play(); }
