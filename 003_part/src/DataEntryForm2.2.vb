@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public NotInheritable Class DataEntryForm2
     Inherits XtraForm
 
-    Private _queryText As String = CallerVerifier.GetString2(-1144242247)
+    Private _formKey As String = CallerVerifier.GetString2(-1144242247)
     Private _controls As New List(Of Control)
     Private _keyList As New List(Of String)
     Private KeyFieldNames As New List(Of String)

@@ -10,7 +10,6 @@ Partial Public NotInheritable Class DataEntryForm2
     Inherits XtraForm
 
 #Region "Global Variables"
-    Private _formKey As String
     Private _keyFieldName As String
     Private _grid As GridControl
     Public LookUpRepository1 As RepositoryItemLookUpEdit

@@ -13,8 +13,6 @@ Partial Public NotInheritable Class DataEntryForm2
 
 #Region "VARIABILI"
 
-    Private _tableName As String
-    Private _keyField As String
     Private _insertedKeys As List(Of String)
 
 #End Region
@@ -62,7 +60,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 ' ResetValueEdit.
                 If ClearOnSave Then ResetValueEdit.EditValue = System.DBNull.Value
 
-                ResultMessage = DataAccess2.BuildSaveSql(Me, _tableName, _keyField, ParameterList, _controls, Nothing, Nothing, String.Empty, String.Empty)
+                ResultMessage = DataAccess2.BuildSaveSql(Me, _formKey, _keyFieldName, ParameterList, _controls, Nothing, Nothing, String.Empty, String.Empty)
 
                 ' An empty SQL string means there is nothing to insert.
                 If ResultMessage = String.Empty Then
@@ -141,7 +139,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 SaveParameters.Add(CallerVerifier.GetString2(-1141944860) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(_descriptionTextEdit.Text)) & CallerVerifier.GetString2(-1144099705) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262))
 
                 ' The update SQL receives the key field names and values along with _recordId.
-                ResultMessage = DataAccess2.BuildUpdateSql(Me, _tableName, _keyField, ParameterList, _controls, _recordId, KeyFieldNames, KeyFieldValues, String.Empty, False, String.Empty)
+                ResultMessage = DataAccess2.BuildUpdateSql(Me, _formKey, _keyFieldName, ParameterList, _controls, _recordId, KeyFieldNames, KeyFieldValues, String.Empty, False, String.Empty)
 
                 ' The batch runs against the existing _recordId, and the data is refreshed only
                 ' after a positive result.

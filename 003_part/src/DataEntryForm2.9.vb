@@ -3,8 +3,6 @@ Imports Microsoft.VisualBasic.CompilerServices
 Partial Public NotInheritable Class DataEntryForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim invCode As String
-
     Private Sub OpenDocumentAction(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             ' A record with no positive id opens nothing and gives no message. Any exception below
@@ -368,8 +366,7 @@ Partial Public NotInheritable Class DataEntryForm2
             OpenEditorButton.Enabled = False
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
-                ' invCode is passed as it stands and is never assigned in this file.
-                Dim fr As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, invCode, CallerVerifier.GetString2(-1144207338), CallerVerifier.GetString2(-1144101327), _recordId, String.Empty)
+                Dim fr As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, _formKey, CallerVerifier.GetString2(-1144207338), CallerVerifier.GetString2(-1144101327), _recordId, String.Empty)
                 Me.AddOwnedForm(fr)
                 fr.Show()
             End If
