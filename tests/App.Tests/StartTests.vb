@@ -9,33 +9,35 @@ Public Class StartTests
 
     <Fact>
     Public Sub MenuItemOpensItsHandlersForm()
-        Dim settings = DataAccess.SettingsKey
-        DataAccess.SettingsKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("App.Tests.Start")
-        Try
-            Dim window As AppHost = AppHost.AppHost
-            FindItem(MainMenu(window).Items, "OpenReportDocument").PerformClick()
-            Dim opened = window.OwnedForms.OfType(Of RecordGridForm5)().Single()
-            Assert.True(opened.Visible)
-            opened.Close()
-        Finally
-            DataAccess.SettingsKey.Close()
-            DataAccess.SettingsKey = settings
-            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("App.Tests.Start")
-        End Try
+        ClickMenuItem("OpenReportDocument",
+            Sub(window)
+                Dim opened = window.OwnedForms.OfType(Of RecordGridForm5)().Single()
+                Assert.True(opened.Visible)
+                opened.Close()
+            End Sub)
     End Sub
 
     ' A main-menu item whose accessor (AppHost.cour) names a form of the source opens that form, not
     ' a plain window: TextReplaceForm, owned by the window, in the slot its Load fills.
     <Fact>
     Public Sub MenuItemOpensTheFormItsAccessorNames()
+        ClickMenuItem("ShowFirstForm",
+            Sub(window)
+                Dim opened = window.OwnedForms.OfType(Of TextReplaceForm)().Single()
+                Assert.Same(opened, ServiceRegistry.GetSlot116())
+                opened.Close()
+            End Sub)
+    End Sub
+
+    ' Clicks the window's menu item with this caption, then checks (and closes) what it opened,
+    ' with the scratch settings key in place.
+    Private Shared Sub ClickMenuItem(caption As String, checkOpened As Action(Of AppHost))
         Dim settings = DataAccess.SettingsKey
         DataAccess.SettingsKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("App.Tests.Start")
         Try
             Dim window As AppHost = AppHost.AppHost
-            FindItem(MainMenu(window).Items, "ShowFirstForm").PerformClick()
-            Dim opened = window.OwnedForms.OfType(Of TextReplaceForm)().Single()
-            Assert.Same(opened, ServiceRegistry.GetSlot116())
-            opened.Close()
+            FindItem(MainMenu(window).Items, caption).PerformClick()
+            checkOpened(window)
         Finally
             DataAccess.SettingsKey.Close()
             DataAccess.SettingsKey = settings
