@@ -286,7 +286,6 @@ namespace AlnoLin.Data
 
 			cJoinOperator = cJoinOperator.Trim();
 			JoinOperatorException(cJoinOperator);
-			roJoinOperator.Insert(iIndex, cJoinOperator);
 
 			// A null value or a boolean column always forces "=", whatever the caller passed; the
 			// caller's operator is then not validated.
@@ -299,10 +298,11 @@ namespace AlnoLin.Data
 				cFilterOperator = "=";
 			}
 
-			// If the join operator is valid but the filter operator is rejected, roJoinOperator
-			// has already received its entry and the parallel lists then differ in length.
+			// Both operators are checked before any list receives an entry, so the parallel lists
+			// keep the same length.
 			cFilterOperator = cFilterOperator.Trim();
 			FilterOperatorException(cFilterOperator);
+			roJoinOperator.Insert(iIndex, cJoinOperator);
 			roFilterOperator.Insert(iIndex, cFilterOperator);
 
 			if (oFilterValue == null)
