@@ -711,6 +711,7 @@ namespace AlnoLin.Data
 
 			int iIndex = -1;
 			iIndex = roActiveBindTable.CurrencyManager.Position;
+			mnuc_Sxesis_Popup(mnuc_Sxesis, EventArgs.Empty);
 			if(mnuc_Sxesis.MenuItems.Count > 0 && iIndex > -1)
 			{
 				tbb_Sxesis.Enabled = true;
