@@ -23,6 +23,7 @@ namespace AlnoLin.Data.OleDb
 		private int						riRecordsBuffer;
 		private int						riRereadRecords;
 		private int						riStartRecord;
+		private int						riLastRecordsLoaded;
 		private string					rcSelectText;
 		private string					rcDBDataTableName;
 		private bool					rbIsFillSchema;
@@ -485,6 +486,7 @@ namespace AlnoLin.Data.OleDb
 			// The start must move past the rows actually loaded, so the next forward step counts
 			// from the end of this page. The position is not advanced when the load returns 0.
 			riStartRecord += liRecordsLoaded;
+			riLastRecordsLoaded = liRecordsLoaded;
 			// A read error is reported to the caller as -1, not as 0. The cursor position has
 			// already been moved by then.
 			if (llContinueAfterNTries)
@@ -514,9 +516,9 @@ namespace AlnoLin.Data.OleDb
 			if (!this.rbIsFillSchema) this.FillSchema();
 
 			CancelEventArgs oCancelEventArgs = new CancelEventArgs();
-			// The previous-page load raises the next-page Before event, and later the next-page
-			// After event. The previous-page events are never raised here.
-			this.OnBeforeFillNextRecords(oCancelEventArgs);
+			// The previous-page load raises the previous-page Before event, and later the
+			// previous-page After event.
+			this.OnBeforeFillPreviousRecords(oCancelEventArgs);
 			if (oCancelEventArgs.Cancel)
 			{
 				return 0;
@@ -528,11 +530,11 @@ namespace AlnoLin.Data.OleDb
 			rbBof						= false;
 			rbEof						= false;
 
-			// Stepping back by two buffers less the overlap makes the new page end where the
-			// current page began, plus the overlap. With buffer 300, overlap 100 and start 600
-			// after a forward read, the start becomes 600 - 500 = 100 and rows 100 to 399 are
-			// loaded.
-			riStartRecord -= (riRecordsBuffer * 2) - riRereadRecords ;
+			// Stepping back by the rows last loaded plus one buffer less the overlap makes the
+			// new page end where the current page began, plus the overlap. With buffer 300,
+			// overlap 100 and start 600 after a forward read of 300 rows, the start becomes
+			// 600 - 500 = 100 and rows 100 to 399 are loaded.
+			riStartRecord -= riLastRecordsLoaded + riRecordsBuffer - riRereadRecords ;
 			if (riStartRecord < 1) 
 			{
 				riStartRecord		= 0;
@@ -564,6 +566,7 @@ namespace AlnoLin.Data.OleDb
 				rbEof = true;
 			
 			riStartRecord += liRecordsLoaded;
+			riLastRecordsLoaded = liRecordsLoaded;
 			if (llContinueAfterNTries)
 				liRecordsLoaded = -1;
 
@@ -572,7 +575,7 @@ namespace AlnoLin.Data.OleDb
 
 			rbInReadAdapterChangeTable = false;
 			ProgramUtils.SetFormCursor(oPreviousCursor);
-			this.OnAfterFillNextRecords();
+			this.OnAfterFillPreviousRecords();
 			
 			return liRecordsLoaded;
 		}
@@ -584,11 +587,11 @@ namespace AlnoLin.Data.OleDb
 		{
 			this.OnBeforeReadAdapterRefresh();
 
-			// Moving back by buffer minus overlap and then letting FillNextRecords subtract the
-			// overlap lands on the start of the page already loaded. With buffer 300, overlap 100
-			// and start 300 after the first page, 300 - 200 - 100 = 0, so rows 0 to 299 are read
-			// again.
-			riStartRecord -= (riRecordsBuffer - riRereadRecords);
+			// Moving back by the rows last loaded minus overlap and then letting FillNextRecords
+			// subtract the overlap lands on the start of the page already loaded. With 300 rows
+			// loaded, overlap 100 and start 300 after the first page, 300 - 200 - 100 = 0, so rows
+			// 0 to 299 are read again.
+			riStartRecord -= (riLastRecordsLoaded - riRereadRecords);
 
 			this.FillNextRecords();
 
