@@ -515,6 +515,7 @@ namespace AlnoLin.Data.SqlClient
 		/// </summary>
 		private void Add_Server(TreeNode oNode)
 		{	
+			roCnnCls = roCnnCls.Clone();
 			roCnnCls.CanSelectDBase = false;
 			roCnnCls.DataBase = "master";
 			// The server is cleared here, and its name is read from roCnnCls only after
