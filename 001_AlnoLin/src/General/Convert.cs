@@ -450,7 +450,7 @@ namespace AlnoLin.General {
                             // The N prefix makes SQL Server treat the literal as Unicode
                             // (nvarchar), matching the CONVERT(NVARCHAR, ...) applied to the
                             // column.
-                            stRetData = "N'" + bData.ToString() + "'";
+                            stRetData = "N'" + (bData ? "1" : "0") + "'";
                             break;
                         }
                     } else {
@@ -525,7 +525,7 @@ namespace AlnoLin.General {
                             stRetData = "'" + daData.ToString("G", CultureInfo.InvariantCulture) + "'";
                             break;
                         default:
-                            stRetData = "N'" + daData.ToString("G", CultureInfo.InvariantCulture) + "'";
+                            stRetData = "N'" + daData.ToString("MMM", CultureInfo.InvariantCulture) + " " + daData.Day.ToString(CultureInfo.InvariantCulture).PadLeft(2) + " " + daData.ToString("yyyy", CultureInfo.InvariantCulture) + " " + daData.ToString("h:mmtt", CultureInfo.InvariantCulture).PadLeft(7) + "'";
                             break;
                         }
                     } else {
