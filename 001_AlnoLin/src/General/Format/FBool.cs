@@ -26,13 +26,14 @@ namespace AlnoLin.General.Format
                 switch (enuProviderType)
                 {
                     case ProviderType.MsJetOleDb:
-                        // LIKE compares text, so the value is quoted as "True" or "False" from
-                        // bool.ToString(). Jet takes a plain quoted literal; every other provider
-                        // gets the N prefix for a Unicode literal.
+                        // LIKE compares text. For Jet the value is quoted as "True" or "False" from
+                        // bool.ToString() as a plain quoted literal; every other provider gets "1"
+                        // or "0", matching its bit-to-text conversion, with the N prefix for a
+                        // Unicode literal.
                         stResult = "'" + boValue.ToString() + "'";
                         break;
                     default:
-                        stResult = "N'" + boValue.ToString() + "'";
+                        stResult = "N'" + (boValue ? "1" : "0") + "'";
                         break;
                 }
             }
