@@ -44,12 +44,12 @@ namespace AlnoLin.General.Format
 				{
 					case ProviderType.MsJetOleDb:
 					{
-						stResult = "'" + dtValue.ToString("MM-dd-yyyy", CultureInfo.InvariantCulture) + "'";
+						stResult = "'" + dtValue.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture) + "'";
 						break;
 					}
 					default:
 					{
-						stResult = "N'" + dtValue.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture) + "'";
+						stResult = "N'" + dtValue.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture) + "'";
 						break;
 					}
 				}		
