@@ -82,15 +82,15 @@ namespace AlnoLin.General.Format
                 {
                     case ProviderType.MsJetOleDb:
                     {
-                        // Used against the text from ToSqlFieldName; note this "G" invariant text
-                        // is M/d/yyyy h:mm:ss tt, not the dd/MM/yyyy shape of the field side.
-                        stRetVal = "'" + dtValue.ToString("G", CultureInfo.InvariantCulture) + "'";
+                        // Used against the text from ToSqlFieldName; this text uses the same
+                        // dd/MM/yyyy HH:mm:ss shape as the field side.
+                        stRetVal = "'" + dtValue.ToString("dd/MM/yyyy HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                         break;
                     }
                     case ProviderType.MsSqlClient:
                     default:
                     {
-                        stRetVal = "N'" + dtValue.ToString("G", CultureInfo.InvariantCulture) + "'";
+                        stRetVal = "N'" + dtValue.ToString("dd/MM/yyyy HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                         break;
                     }
                 }
@@ -109,9 +109,9 @@ namespace AlnoLin.General.Format
                         }
                         else
                         {
-                            // Format uses the current culture for separators, so the "-" and ":"
-                            // literals stay fixed but month and time digits follow this pattern.
-                            stRetVal = "#" + dtValue.ToString("MM-dd-yyyy HH:mm:ss") + "#";
+                            // Format uses the invariant culture, so the "-" and ":" separators and
+                            // the Gregorian year stay fixed whatever the current culture.
+                            stRetVal = "#" + dtValue.ToString("MM-dd-yyyy HH:mm:ss", CultureInfo.InvariantCulture) + "#";
                         }
                         break;
                     }
@@ -129,7 +129,7 @@ namespace AlnoLin.General.Format
                         {
                             // Style 102 is yyyy.mm.dd; the string is built with "-" separators and
                             // parsed by SQL Server, for example 2012-11-16 14:05:09.
-                            stRetVal = "CONVERT(DATETIME, '" + dtValue.ToString("yyyy-MM-dd HH:mm:ss") + "', 102)";
+                            stRetVal = "CONVERT(DATETIME, '" + dtValue.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "', 102)";
                         }
                         break;
                     }
