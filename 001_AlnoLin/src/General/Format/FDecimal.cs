@@ -176,9 +176,10 @@ namespace AlnoLin.General.Format
         public FDecimal(decimal deValue, int inLenOfDigits, int inLenOfDecimalDigits, string stFormat) : this(deValue)
         {
             this.LenOfDigits = inLenOfDigits;
-            // LenOfDigits is applied before LenOfDecimalDigits. The value is first checked against
-            // the unrounded whole digits, then rounded to the new decimals through SetValue.
+            // LenOfDigits is applied before LenOfDecimalDigits. The initial value is then set
+            // again, so it is rounded to the new decimals rather than to the culture's.
             this.LenOfDecimalDigits = inLenOfDecimalDigits;
+            this.SetValue(deValue);
             this.Format = stFormat;
         }
 
@@ -307,7 +308,10 @@ namespace AlnoLin.General.Format
                     // The stored value is passed back through SetValue so that it is rounded to
                     // the new number of decimals. That path raises BeforeChangeValue, and a
                     // handler can cancel the rounding.
-                    SetValue(rdeValue);
+                    if (!IsNull())
+                    {
+                        SetValue(rdeValue);
+                    }
                 }
             }
         }
