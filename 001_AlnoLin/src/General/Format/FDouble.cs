@@ -235,10 +235,11 @@ public class FDouble : IField
 	public FDouble(double doValue, int inLenOfDigits, int inLenOfDecimalDigits, string stFormat) : this(doValue)
 	{
 		LenOfDigits = inLenOfDigits;
-		// The value was already rounded by the constructor call above, using the culture's
-		// decimals. Raising LenOfDecimalDigits here cannot bring back digits that were dropped.
-		// With a culture of 2 decimals, (1.2345, 9, 4, "F") keeps 1.23.
+		// The constructor call above rounded the value to the culture's decimals, so the value
+		// is stored again once LenOfDecimalDigits is set. With a culture of 2 decimals,
+		// (1.2345, 9, 4, "F") keeps 1.2345.
 		LenOfDecimalDigits = inLenOfDecimalDigits;
+		SetValue(doValue);
 		Format = stFormat;
 	}
 
