@@ -310,7 +310,8 @@ namespace AlnoLin.General.Format
                     OnDecimalDigitsChanged();
                     OnFormatChanged();
                     // Επιβολή του αλλαγμένου αριθμού δεκαδικών ψηφίων στην εσωτερική τιμή (αν υπάρχει τιμή).
-                    SetValue(rflValue);
+                    if (!IsNull())
+                        SetValue(rflValue);
                 }
             }
         }
