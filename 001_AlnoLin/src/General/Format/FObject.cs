@@ -133,6 +133,7 @@ namespace AlnoLin.General.Format
 		
 		private void InitClass()
 		{
+			robValue = "";
 			rstFormat = "";
 			rinLenOfDigits = MaxLenOfDigits;
 			// The decimal count comes from the current culture, so it differs between machines.
