@@ -128,9 +128,9 @@ namespace AlnoLin.General.Format
                         stResult = string.Format("Format({0},'HH:mm')", stFieldName);
                         break;
                     default:
-                        // On other providers the column is converted to NVARCHAR with style 103
-                        // before the text comparison.
-                        stResult = string.Format("CONVERT(NVARCHAR, {0}, 103)", stFieldName);
+                        // On other providers the column is converted to NVARCHAR(5) with style 108
+                        // (hh:mi) before the text comparison.
+                        stResult = string.Format("CONVERT(NVARCHAR(5), {0}, 108)", stFieldName);
                         break;
                 }
             }
