@@ -975,7 +975,7 @@ namespace AlnoLin.General.Format
 		{
 			// The input is lowercased before it is compared, so a NullText containing capitals
 			// never matches. A match stores null instead of parsing the text.
-			if ( stValue.ToLower() == this.NullText )
+			if ( ( stValue == null ) || ( stValue.ToLower() == this.NullText ) )
 			{
 				((IField)roFClass).SetNull();
 			}
