@@ -1126,8 +1126,8 @@ namespace AlnoLin.General.Format
 				{
 					if (pm_Row.Table.Columns[stFieldName].AllowDBNull)
 					{
-						// Assigning null to a DataRow column that allows DBNull stores DBNull.
-						pm_Row[stFieldName] = null;
+						// A column that allows DBNull receives DBNull.Value for a null editor.
+						pm_Row[stFieldName] = DBNull.Value;
 					}
 					else
 					{
