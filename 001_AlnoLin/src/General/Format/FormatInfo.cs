@@ -416,9 +416,9 @@ namespace AlnoLin.General.Format
                         case TypeCode.String:
                             // A text column with MaxLength above 50 gets 51 characters so that it
                             // crosses the >50 test below. That test cuts the text back to 50 and
-                            // turns the column multiline. MaxLength must be zero or more here,
+                            // turns the column multiline. A negative MaxLength counts as zero here,
                             // because new string rejects a negative count.
-                            stColValueToFind = new string('G', oColumn.MaxLength > 50 ? 51 : oColumn.MaxLength);
+                            stColValueToFind = new string('G', oColumn.MaxLength > 50 ? 51 : Math.Max(oColumn.MaxLength, 0));
                             break;
                         case TypeCode.Boolean:
                             stColValueToFind = new string('G', stColumnName.Length);
@@ -1121,10 +1121,10 @@ namespace AlnoLin.General.Format
                         oDataTxtCol.MappingName = stColName;
                         oDataTxtCol.HeaderText = stDesc;
                         oDataTxtCol.Alignment = HorizontalAlignment.Left;
-                        // MaxLength comes from the table schema and must be zero or more for new
-                        // string below. Anything over 50 is capped at 50 and switches the editor
-                        // to multiline.
-                        nByteLen = oColumn.MaxLength;
+                        // MaxLength comes from the table schema and counts as zero when negative,
+                        // since new string below rejects a negative count. Anything over 50 is
+                        // capped at 50 and switches the editor to multiline.
+                        nByteLen = Math.Max(oColumn.MaxLength, 0);
                         if (nByteLen > 50)
                         {
                             nByteLen = 50;
