@@ -74,6 +74,10 @@ namespace AlnoLin.IO
 		{
 			if(!serialPort.IsOpen)
 			{
+				// Nothing kept from an earlier opening is joined to what this one receives.
+				pendingData = "";
+				callerData.ClearData();
+
 				try
 				{
 					// The handler is attached before Open so that no reply to the prepare command
@@ -128,6 +132,8 @@ namespace AlnoLin.IO
 
 		string serialPortData = "";
 
+		private string pendingData = "";
+
 		public string SerialPortData
 		{
 			get {return serialPortData;}
@@ -153,15 +159,20 @@ namespace AlnoLin.IO
 		}
 
 		/// <summary>
-		/// Called from the serial port's background thread with whatever ReadExisting returned. A
-		/// record split across two reads is parsed as two incomplete records.
+		/// Called from the serial port's background thread with whatever ReadExisting returned.
+		/// Fields and unfinished lines are kept across reads until a complete record is found.
 		/// </summary>
 		private void SetCallerData(string pData)
 		{
 			string[] s  = {"\r", "\n"};
+			pData = pendingData + pData;
+			int lastBreak = pData.LastIndexOfAny(new char[] {'\r', '\n'});
+			pendingData = pData.Substring(lastBreak + 1);
+			pData = pData.Substring(0, lastBreak + 1);
 			string[] receivedLine = pData.Split(s, StringSplitOptions.RemoveEmptyEntries);
 			
-			callerData.ClearData();
+			if(callerData.IsOkCallData)
+				callerData.ClearData();
 
 			string line;
 
@@ -199,8 +210,8 @@ namespace AlnoLin.IO
 				}
 			}
 
-			// With the default setting, the event fires only when date, time and number were all
-			// found in this single read.
+			// With the default setting, the event fires only when date, time and number have all
+			// been found for the current record.
 			if(RaiseEventOnlyIsOkCallData)
 			{
 				if(callerData.IsOkCallData)
