@@ -140,15 +140,17 @@ namespace AlnoLin.IO
 
 			if(ScaleModel == Scales.Uwe || ScaleModel == Scales.Vedia_VDS)
 			{
-				// Only a read that finds exactly 17 bytes waiting is parsed; a reply that arrives
-				// in pieces or with extra bytes is ignored and left in the buffer.
-				if(BytesToRead == 17)
+				// A reply is 17 bytes with no terminator. Pieces stay buffered until a whole reply is
+				// waiting; with more waiting, whole replies are read one at a time in the order they
+				// came, and the bytes of a reply still arriving stay for the next event.
+				while(BytesToRead >= 17)
 				{
-					string indata = "";
+					char[] indata = new char[17];
 
-					indata = sp.ReadExisting();
+					int inRead = sp.Read(indata, 0, 17);
+					BytesToRead -= inRead;
 
-					SetScaleData(indata);
+					SetScaleData(new string(indata, 0, inRead));
 				}
 			}
 		}
