@@ -629,7 +629,14 @@ namespace AlnoLin.Printing.Forms
 			{
 				if(File.Exists(pm_ImageToLoad))
 				{
-					ctl_picP2Picture.Image =	Image.FromFile(pm_ImageToLoad);
+					try
+					{
+						ctl_picP2Picture.Image =	Image.FromFile(pm_ImageToLoad);
+					}
+					catch(Exception a)
+					{
+						MessageBox.Show(a.Message, "Ανοιγμα Αρχείου", MessageBoxButtons.OK, MessageBoxIcon.Hand);
+					}
 				}
 				else
 				{
@@ -1512,6 +1519,14 @@ namespace AlnoLin.Printing.Forms
 			else if(kli_RepItem.Source == ReportItemSource.UserItem)
 			{
 				TreeNode kli_FindNode = Solbetor_FindNodeLevel_1(Solbetor_cnstNodeForUserCol, kli_OldNameNode);
+				if(kli_FindNode != null)
+				{
+					kli_FindNode.Text = kli_NewNameNode;
+				}
+			}
+			else if(kli_RepItem.Source == ReportItemSource.ReportItem)
+			{
+				TreeNode kli_FindNode = Solbetor_FindNodeLevel_1(Solbetor_cnstNodeForRepCols, kli_OldNameNode);
 				if(kli_FindNode != null)
 				{
 					kli_FindNode.Text = kli_NewNameNode;
