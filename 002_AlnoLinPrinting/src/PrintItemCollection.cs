@@ -214,7 +214,7 @@ namespace AlnoLin.Printing
                     {
                         // The slots are nulled, but the PrintItem objects themselves are not
                         // disposed.
-                        this.List[i] = null;
+                        this.InnerList[i] = null;
                     }
                     this.m_Disposed = true;
                 }
