@@ -415,7 +415,7 @@ namespace AlnoLin.Printing
 
 				if (!pmAllowRetNull)
 				{
-					if (returningObject == null)
+					if (returningObject == null || returningObject == DBNull.Value)
 					{
 						switch (Field.GetVariableGroupType(
 							this.DataSetToPrint.Tables[pmTable].Columns[pmField].DataType))
@@ -1392,6 +1392,7 @@ namespace AlnoLin.Printing
 					e.Graphics.FillRectangle(pBackgroundBrush, items[i].RectangleF);
 				}
 
+				if (pFont == null) pFont = (Font)Control.DefaultFont.Clone();
 				e.Graphics.DrawString(items[i].FormatedValue,pFont,pTextBrush,
 					items[i].RectangleF,pFormat);
 
@@ -1491,7 +1492,7 @@ namespace AlnoLin.Printing
 						{
 							// Empty detail comments are skipped entirely, so they take no line
 							// space.
-							if (plnOrigin.Value.ToString().Trim().Length == 0)
+							if (Convert.ToString(plnOrigin.Value).Trim().Length == 0)
 							{
 								continue;
 							}
@@ -1509,11 +1510,12 @@ namespace AlnoLin.Printing
 
 								pFont = new Font(item.FontName, item.FontSize, fontStyle);
 							}
+							if (pFont == null) pFont = (Font)Control.DefaultFont.Clone();
 
 							int intWidthOfRect = Field.ToInt32(plnOrigin.RectangleF.Width);
 							SizeF newSizeRect =
 								e.Graphics.MeasureString(
-									plnOrigin.Value.ToString(),
+									Convert.ToString(plnOrigin.Value),
 									pFont,
 									intWidthOfRect);
 
@@ -1569,11 +1571,12 @@ namespace AlnoLin.Printing
 
 							pFont = new Font(item.FontName, item.FontSize, fontStyle);
 						}
+						if (pFont == null) pFont = (Font)Control.DefaultFont.Clone();
 
 						int intWidthOfRect = Field.ToInt32(plnOrigin.RectangleF.Width);
 						SizeF newSizeRect =
 							e.Graphics.MeasureString(
-							plnOrigin.Value.ToString(),
+							Convert.ToString(plnOrigin.Value),
 							pFont,
 							intWidthOfRect);
 
@@ -1637,6 +1640,7 @@ namespace AlnoLin.Printing
 					e.Graphics.FillRectangle(pBackgroundBrush, newLine[i].RectangleF);
 				}
 
+				if (pFont == null) pFont = (Font)Control.DefaultFont.Clone();
 				e.Graphics.DrawString(newLine[i].FormatedValue, pFont, pTextBrush,
 					newLine[i].RectangleF, pFormat);
 
