@@ -882,9 +882,9 @@ namespace AlnoLin.Printing
 					for (int xLop = 0; xLop < List.Count; xLop ++)
 					{
 						// Slots are set to null rather than removed, so Count is unchanged.
-						// Setting a slot this way raises OnSet and OnValidate, and OnValidate
-						// throws ArgumentNullException for null.
-						List[xLop] = null;  //Set it null.
+						// Setting a slot through InnerList raises neither OnSet nor OnValidate,
+						// so a null value is accepted.
+						InnerList[xLop] = null;  //Set it null.
 					}//End of via all the items in list.
 
 					// Only set when every slot has been cleared; a call with false leaves the flag
