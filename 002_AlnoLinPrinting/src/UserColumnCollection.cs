@@ -451,7 +451,7 @@ namespace AlnoLin.Printing
                     for (int i = 0; i < this.List.Count; i++)
                     {
                         // This nulls the list slots but does not dispose the UserColumn objects.
-                        this.List[i] = null;
+                        this.InnerList[i] = null;
                     }
                     // The flag is set only on the managed path, so Dispose(false) leaves the
                     // collection free to be disposed again later.
