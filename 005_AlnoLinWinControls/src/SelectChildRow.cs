@@ -691,8 +691,10 @@ namespace AlnoLin.WinControls {
       int linLastRowNum;
       int linNumRowVisible;
 
-      // Reset before any handling, so every key press re-arms the arrow/Enter search check below.
-      rinTextLen = -1;
+      // In find-with-any-key mode every key press first marks the text as changed since the last
+      // read; in arrow/Enter mode the length is kept, so Down moves through the rows after a search.
+      if (this.FindWithEnyKey) {
+        rinTextLen = -1; }
 
       // Ctrl+End toggles the search mode only when the check box is shown, i.e.
       // AllowChangeFindStyle is true.
