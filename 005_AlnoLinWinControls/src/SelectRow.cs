@@ -41,6 +41,7 @@ namespace AlnoLin.WinControls
                 private SelectRowFindOperator renuFindOperator;
                 private bool rboAllowChangeFindFieldName;
                 private bool rboAllowChangeLabelText;
+                private bool rboAllowChangeFindStyle;
                 private bool rboAllowChangeSorts;
                 private bool rboAllowStoreRowValueToTextOnLeave;
                 private FieldEditAction renuAction;
@@ -133,7 +134,8 @@ namespace AlnoLin.WinControls
                         rinDropDownHeight = 108;
                         rinDropDownWidth = 320;
                         renuGridAlign = SelectRowGridAlign.Bottom;
-                        rinTextLen = 0;
+                        // No read has happened yet, so the first Down or Enter searches.
+                        rinTextLen = -1;
                         roBindTable = null;
                         frmSelectRow = new Frm_SelectRow(this);
                         // Row 0 holds the operator text passed to the filter, row 1 the short form
@@ -148,6 +150,7 @@ namespace AlnoLin.WinControls
                         rboAllowChangeFindFieldName = true;
                         rboAllowChangeSorts = true;
                         rboAllowStoreRowValueToTextOnLeave = true;
+                        rboAllowChangeFindStyle = true;
                         rboAllowChangeLabelText = true;                        
                 }
 
@@ -704,8 +707,12 @@ namespace AlnoLin.WinControls
                 
                 private void TextBox_KeyDown(object sender, System.Windows.Forms.KeyEventArgs e)
                 {
-                        // Every key press first marks the text as changed since the last read.
-                        rinTextLen = -1;
+                        // In search-on-each-change mode, every key press first marks the text as
+                        // changed since the last read.
+                        if(FindWithEnyKey)
+                        {
+                                rinTextLen = -1;
+                        }
                 
                         //Ctrl-End Αλλαγή Τύπου Αναζήτησης
                         if(e.Control == true && e.KeyCode == System.Windows.Forms.Keys.End && this.AllowChangeFindStyle)
@@ -1643,11 +1650,12 @@ namespace AlnoLin.WinControls
                         get
                         {
                                 bool boAllow = false;
-                                // The check box's visibility is the stored value. Before the check
-                                // box exists, the value reads as false.
+                                // The stored value is kept in a field, and the check box's
+                                // visibility follows it. Before the check box exists, the value
+                                // reads as false.
                                 if(chkFindWithEnyKey != null)
                                 {
-                                        boAllow = chkFindWithEnyKey.Visible;
+                                        boAllow = rboAllowChangeFindStyle;
                                 }
                                 return (boAllow);
                         }
@@ -1655,6 +1663,7 @@ namespace AlnoLin.WinControls
                         {
                                 if(AllowChangeFindStyle != value)
                                 {
+                                        rboAllowChangeFindStyle = value;
                                         if(chkFindWithEnyKey != null)                                
                                         {
                                                 chkFindWithEnyKey.Visible = value;
