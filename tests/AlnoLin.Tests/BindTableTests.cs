@@ -31,5 +31,19 @@ namespace AlnoLin.Tests
                 invoices.GetSqlFiltersCurrentAndParentRelations());
             Assert.Equal("No DESC, Total", invoices.GetSqlSorts());
         }
+
+        [Fact]
+        public void AConditionWithARejectedOperatorLeavesNoPartBehindForTheNextCondition()
+        {
+            var customers = new BindTable("Customers", "SELECT * FROM Customers");
+            customers.DataTable.Columns.Add("Name", typeof(string));
+            var name = customers.BindFilters.Add("Name");
+
+            Assert.Throws<ArgumentException>(() => name.Add("AND", "!=", "Παπ%"));
+            name.Add("OR", "LIKE", "Παπ%");
+
+            Assert.Equal(1, name.Count);
+            Assert.Equal("Name LIKE N'Παπ%'", name.GetSqlFilters(false));
+        }
     }
 }
