@@ -20,6 +20,7 @@ namespace AlnoLin.Data.SqlClient
 		private int   riRecordsBuffer = 0;     // εγγραφές ανα ανάγνωση
 		private int   riRereadRecords = 0;     // εγγραφές ανανέωσης αρχείου
 		private int   riStartRecord = 0;       // η θέση από την οποία θα διαβαστεί
+		private int   riLastRecordsRead = 0;   // εγγραφές της τελευταίας ανάγνωσης
 
 		private string rcSelectText = null;       // η παράμετρος Select
 		private string rcDBDataTableName = null;  // το όνομα πίνακα που διαβάζει
@@ -573,6 +574,7 @@ namespace AlnoLin.Data.SqlClient
 			// The start moves forward by the rows actually read, so the next call works from the
 			// end of this page. On an error it does not move.
 			riStartRecord += riRecordsRead;
+			riLastRecordsRead = riRecordsRead;
 
 			if (blIsError)
 			{
@@ -613,11 +615,11 @@ namespace AlnoLin.Data.SqlClient
 			rbBof = false;
 			rbEof = false;
 
-			// Stepping back: the start is moved back past the page just read and the page before
-			// it, then forward by RereadRecords so that the rows overlapping the current page are
-			// read again. With the defaults of 300 and 100 the start goes back by 500; for
-			// example, from 900 it goes to 400.
-			riStartRecord -= riRecordsBuffer*2 - riRereadRecords;
+			// Stepping back: the start is moved back past the rows last read and the page before
+			// them, then forward by RereadRecords so that the rows overlapping the current page are
+			// read again. With the defaults of 300 and 100 and a full page last read the start goes
+			// back by 500; for example, from 900 it goes to 400.
+			riStartRecord -= riLastRecordsRead + riRecordsBuffer - riRereadRecords;
 			if (riStartRecord < 1)
 			{
 				riStartRecord = 0;
@@ -656,6 +658,7 @@ namespace AlnoLin.Data.SqlClient
 				rbEof = true;
 			}
 			riStartRecord += riRecordsRead;
+			riLastRecordsRead = riRecordsRead;
 
 			if (blIsError)
 			{
@@ -678,9 +681,9 @@ namespace AlnoLin.Data.SqlClient
 
 			// Refresh moves the start back to the beginning of the current page, less the reread
 			// amount. FillNextRecords then subtracts RereadRecords again, so the same page is read
-			// once more from its original start. For example, a start of 600 with 300 and 100 goes
-			// to 400 here and to 300 in FillNextRecords.
-			riStartRecord -= riRecordsBuffer - riRereadRecords;
+			// once more from its original start. For example, a start of 600 after 300 rows read
+			// with an overlap of 100 goes to 400 here and to 300 in FillNextRecords.
+			riStartRecord -= riLastRecordsRead - riRereadRecords;
 			FillNextRecords();
 
 			OnAfterReadAdapterRefresh();
