@@ -537,9 +537,10 @@ namespace AlnoLin.General {
                             if(daData == DateTime.Parse("01/01/0001", CultureInfo.InvariantCulture)) {
                                 stRetData = "IS NULL";
                             } else {
-                                // No format provider is given, so the ":" separators come from the
-                                // current culture; the result is like #03-15-2024 14:05:00#.
-                                stRetData = "#" + daData.ToString("MM-dd-yyyy HH:mm:ss") + "#";
+                                // The invariant culture keeps the ":" separators and the Gregorian
+                                // year whatever the current culture; the result is like
+                                // #03-15-2024 14:05:00#.
+                                stRetData = "#" + daData.ToString("MM-dd-yyyy HH:mm:ss", CultureInfo.InvariantCulture) + "#";
                             }
                             break;
                         default:
@@ -552,7 +553,7 @@ namespace AlnoLin.General {
                                 // Style 102 is the ANSI yyyy.mm.dd style; the text, for example
                                 // '2024-03-15 14:05:00', carries no milliseconds, so sub-second
                                 // parts are dropped.
-                                stRetData = "CONVERT(DATETIME, '" + daData.ToString("yyyy-MM-dd HH:mm:ss") + "', 102)";
+                                stRetData = "CONVERT(DATETIME, '" + daData.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "', 102)";
                             }
                             break;
                         }
@@ -861,7 +862,8 @@ namespace AlnoLin.General {
 /// <returns>Η τιμή μετατρέψιμη στην ανάλογη μορφή για έγκυρο Sql string.</returns>
         public static string ToSqlValueForFindRecord(object obValue, ProviderType enuProviderType) {
             // A null obValue throws a NullReferenceException on ToString(); the text comes from
-            // the current culture, and quotes are doubled as in ToSqlValue.
+            // the current culture, except for SQL Server bit and date values below, and quotes
+            // are doubled as in ToSqlValue.
             string stRetValue = "";
 
             switch(enuProviderType) {
@@ -869,7 +871,15 @@ namespace AlnoLin.General {
                 stRetValue = "'" + obValue.ToString().Replace("'", "''") + "'";
                 break;
             default:
-                stRetValue = "N'" + obValue.ToString().Replace("'", "''") + "'";
+                // CONVERT(NVARCHAR, ..., 103) gives 1 or 0 for a bit column and dd/mm/yyyy for a
+                // date column, so such values are written the same way.
+                if(obValue is bool) {
+                    stRetValue = "N'" + ((bool)obValue ? "1" : "0") + "'";
+                } else if(obValue is DateTime) {
+                    stRetValue = "N'" + ((DateTime)obValue).ToString("dd/MM/yyyy", CultureInfo.InvariantCulture) + "'";
+                } else {
+                    stRetValue = "N'" + obValue.ToString().Replace("'", "''") + "'";
+                }
                 break;
             }
 
