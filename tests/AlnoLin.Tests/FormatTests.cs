@@ -37,5 +37,18 @@ namespace AlnoLin.Tests
                 Thread.CurrentThread.CurrentCulture = saved;
             }
         }
+
+        [Fact]
+        public void SqlServerLikeValuesAreWrittenAsTheColumnConvertedToText()
+        {
+            var at = new DateTime(2024, 3, 5, 14, 5, 9);
+            // CONVERT(NVARCHAR, col, 103) + ' ' + CONVERT(NVARCHAR, col, 108)
+            Assert.Equal("N'05/03/2024 14:05:09'", FDateTime.ToSqlString(at, AlnoLin.Data.ProviderType.MsSqlClient, true));
+            // CONVERT(NVARCHAR, col) of a datetime: style 0, mon dd yyyy hh:miAM
+            Assert.Equal("N'Mar  5 2024  2:05PM'", AlnoLin.General.Convert.ToSqlValue(at, AlnoLin.Data.ProviderType.MsSqlClient, true));
+            // CONVERT(NVARCHAR, col) of a bit
+            Assert.Equal("N'1'", FBool.ToSqlString(true, AlnoLin.Data.ProviderType.MsSqlClient, true));
+            Assert.Equal("CONVERT(NVARCHAR(5), Start, 108)", FTime.ToSqlFieldName("Start", AlnoLin.Data.ProviderType.MsSqlClient, true));
+        }
     }
 }
