@@ -45,5 +45,24 @@ namespace AlnoLin.Tests
             Assert.Equal(1, name.Count);
             Assert.Equal("Name LIKE N'Παπ%'", name.GetSqlFilters(false));
         }
+
+        [Fact]
+        public void ADateFilterKeepsTheGregorianYearUnderAnotherCalendar()
+        {
+            var saved = System.Threading.Thread.CurrentThread.CurrentCulture;
+            System.Threading.Thread.CurrentThread.CurrentCulture = new System.Globalization.CultureInfo("th-TH");
+            try
+            {
+                var invoices = new BindTable("Invoices", "SELECT * FROM Invoices");
+                invoices.DataTable.Columns.Add("Issued", typeof(DateTime));
+                invoices.BindFilters.Add("Issued").Add("AND", ">=", new DateTime(2024, 3, 5));
+
+                Assert.Equal("(Issued >= CONVERT(DATETIME, '2024-03-05 00:00:00', 102))", invoices.GetSqlFilters(false));
+            }
+            finally
+            {
+                System.Threading.Thread.CurrentThread.CurrentCulture = saved;
+            }
+        }
     }
 }
