@@ -183,9 +183,11 @@ namespace AlnoLin.General.Format
             : this(flValue)
         {
             LenOfDigits = inLenOfDigits;
-            // The decimal count is applied after the digit count, so the value is re-rounded
-            // again. Format is set last and only raises FormatChanged.
+            // The constructor call above rounded the value to the culture's decimals, so the value
+            // is stored again once LenOfDecimalDigits is set. Format is set last and only raises
+            // FormatChanged.
             LenOfDecimalDigits = inLenOfDecimalDigits;
+            SetValue(flValue);
             this.Format = stFormat;
         }
 
