@@ -817,13 +817,13 @@ namespace AlnoLin.General.Format
 		/// <summary>
 		/// AllowNull comes from the column's AllowDBNull. The column length is copied only for
 		/// String columns; for any other type the default length stays in place. A DataColumn with
-		/// no limit reports MaxLength as -1.
+		/// no limit reports MaxLength as -1, and then the default length stays in place as well.
 		/// </summary>
 		public Field( System.Data.DataColumn oDataColumn ) : this( oDataColumn.DataType )
 		{
 			AllowNull	= oDataColumn.AllowDBNull;
 
-			if ( this.GetValueTypeCode() == System.TypeCode.String )
+			if ( ( this.GetValueTypeCode() == System.TypeCode.String ) && ( oDataColumn.MaxLength >= 0 ) )
 			{
 				LenOfDigits = oDataColumn.MaxLength;
 			}
