@@ -58,8 +58,9 @@ namespace AlnoLin.General.Format
 			this.DBFieldName = oDataColumn.ColumnName;
 			this.AllowNull   = oDataColumn.AllowDBNull;
 
-			// LenOfDigits is taken from the column's MaxLength only for string columns.
-			if (this.GetValueTypeCode() == TypeCode.String)
+			// LenOfDigits is taken from the column's MaxLength only for string columns with a limit;
+			// a column with no limit reports -1.
+			if (this.GetValueTypeCode() == TypeCode.String && oDataColumn.MaxLength >= 0)
 			{
 				this.LenOfDigits = oDataColumn.MaxLength;
 			}
