@@ -1,4 +1,5 @@
 using System;
+using System.Data;
 using System.Globalization;
 using System.Threading;
 using System.Windows.Forms;
@@ -49,6 +50,25 @@ namespace AlnoLin.Tests
             // CONVERT(NVARCHAR, col) of a bit
             Assert.Equal("N'1'", FBool.ToSqlString(true, AlnoLin.Data.ProviderType.MsSqlClient, true));
             Assert.Equal("CONVERT(NVARCHAR(5), Start, 108)", FTime.ToSqlFieldName("Start", AlnoLin.Data.ProviderType.MsSqlClient, true));
+        }
+
+        [Fact]
+        public void FieldEditsBuiltFromTableColumnsWriteTheirTextAndTheirNullBackToTheRow()
+        {
+            var table = new DataTable("Items");
+            table.Columns.Add("Name", typeof(string));
+            table.Columns.Add("Price", typeof(decimal));
+            var edits = new FieldEditCollection();
+            FieldEdit name = edits.Add("Name", new TextBox(), table.Columns["Name"]);
+            FieldEdit price = edits.Add("Price", new TextBox(), table.Columns["Price"]);
+            name.SetValue("Παπαδόπουλος");
+            price.SetNull();
+            price.LenOfDecimalDigits = 4;
+
+            DataRow row = table.NewRow();
+            edits.WriteValuesTo(row, false, false);
+            Assert.Equal("Παπαδόπουλος", row["Name"]);
+            Assert.Equal(DBNull.Value, row["Price"]);
         }
     }
 }
