@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Drawing;
 using System.Globalization;
 using System.Threading;
 using System.Windows.Forms;
@@ -69,6 +70,19 @@ namespace AlnoLin.Tests
             edits.WriteValuesTo(row, false, false);
             Assert.Equal("Παπαδόπουλος", row["Name"]);
             Assert.Equal(DBNull.Value, row["Price"]);
+        }
+
+        [Fact]
+        public void GridStyleIsBuiltForATextColumnWithNoLengthLimit()
+        {
+            var table = new DataTable("Items");
+            table.Columns.Add("Name", typeof(string));
+            using (var bitmap = new Bitmap(10, 10))
+            {
+                DataGridTableStyle style = FormatInfo.GetDataGridTableStyleFromTable(Graphics.FromImage(bitmap),
+                    SystemFonts.DefaultFont, table, DataGridFormatFromTableCompute.TableColumnTypeLenght);
+                Assert.Equal(50, style.GridColumnStyles["Name"].Width);
+            }
         }
     }
 }
