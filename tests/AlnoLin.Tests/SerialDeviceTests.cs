@@ -53,6 +53,33 @@ namespace AlnoLin.Tests
         }
 
         [Fact]
+        public void ScaleReadsRepliesThatArriveTogetherOneAtATime()
+        {
+            if (SerialPair.RanInChildRun(nameof(ScaleReadsRepliesThatArriveTogetherOneAtATime)))
+                return;
+            using (var pair = new SerialPair())
+            {
+                var scale = new Scale(Scales.Elicom) { DieresiBaroys = 1000, DieresiTimis = 100, DieresiAksias = 100 };
+                scale.SerialPort.PortName = pair.ProgramEnd;
+                scale.OpenSerialPort();
+
+                // 1.250 kg for 3.13, then 2.000 kg for 3.00, whose first 5 bytes come with the first.
+                byte[] first = { 0, 5, 2, 1, 0, 0, 0, 5, 2, 0, 0, 3, 1, 3, 0, 0, 0 };
+                byte[] second = { 0, 0, 0, 2, 0, 0, 0, 5, 1, 0, 0, 0, 0, 3, 0, 0, 0 };
+                pair.Device.Write(first.Concat(second.Take(5)).ToArray(), 0, 22);
+                SerialPair.RaiseDataReceived(scale.SerialPort, 22);
+                Assert.Equal(1.25, scale.ScaleBaros);
+                Assert.Equal(3.13m, scale.ScaleAksia);
+
+                pair.Device.Write(second, 5, 12);
+                SerialPair.RaiseDataReceived(scale.SerialPort, 17);
+                Assert.Equal(2.0, scale.ScaleBaros);
+                Assert.Equal(3.00m, scale.ScaleAksia);
+                scale.CloseSerialPort();
+            }
+        }
+
+        [Fact]
         public void CallerIdPreparesTheModemAndReadsTheCallersNumber()
         {
             if (SerialPair.RanInChildRun(nameof(CallerIdPreparesTheModemAndReadsTheCallersNumber)))
@@ -75,6 +102,30 @@ namespace AlnoLin.Tests
 
                 callerId.AnswerIncomingCall();
                 Assert.Equal("ATA\r\n\n", Encoding.ASCII.GetString(pair.ReadFromProgram(6)));
+                callerId.CloseSerialPort();
+            }
+        }
+
+        [Fact]
+        public void CallerIdReadsARecordThatArrivesInTwoReads()
+        {
+            if (SerialPair.RanInChildRun(nameof(CallerIdReadsARecordThatArrivesInTwoReads)))
+                return;
+            using (var pair = new SerialPair())
+            {
+                var callerId = new CallerID { ModemPrepareCommand = "" };
+                bool received = false;
+                callerId.CallerDataReceived += (s, e) => received = true;
+                callerId.SerialPort.PortName = pair.ProgramEnd;
+                callerId.OpenSerialPort();
+
+                pair.Device.Write("RING\r\nDATE=1214\r\nTIME=09");
+                SerialPair.RaiseDataReceived(callerId.SerialPort, 24);
+                pair.Device.Write("30\r\nNMBR=2101234567\r\n");
+                SerialPair.RaiseDataReceived(callerId.SerialPort, 21);
+                Assert.True(received);
+                Assert.Equal("0930", callerId.CallerData.CallTime);
+                Assert.Equal("2101234567", callerId.CallerData.CallFrom);
                 callerId.CloseSerialPort();
             }
         }
