@@ -178,6 +178,7 @@ namespace AlnoLin.WinControls {
     private Frm_SelectChildRow frmSelectChildRow;
 
     private bool rboAllowChangeFindFieldName;
+    private bool rboAllowChangeFindStyle;
     private bool rboAllowChangeLabelText;
     private bool rboAllowChangeSorts;
     private bool rboAllowStoreRowValueToTextOnLeave;
@@ -275,6 +276,7 @@ namespace AlnoLin.WinControls {
       rboAllowChangeFindFieldName = true;
       rboAllowChangeSorts = true;
       rboAllowStoreRowValueToTextOnLeave = true;
+      rboAllowChangeFindStyle = true;
       rboAllowChangeLabelText = true; 
     }
 
@@ -1119,11 +1121,14 @@ namespace AlnoLin.WinControls {
     public bool AllowChangeFindStyle {
       get { 
         bool llReturn = false;
+        // The value is kept in a field: the check box's Visible reads false while the control is
+        // on a form that is not shown yet, whatever was set.
         if (this.chkFindWithEnyKey != null) {
-          llReturn = this.chkFindWithEnyKey.Visible; }
+          llReturn = rboAllowChangeFindStyle; }
         return llReturn; }
       set { 
         if (this.AllowChangeFindStyle != value) {
+          rboAllowChangeFindStyle = value;
           if (this.chkFindWithEnyKey != null) {
             this.chkFindWithEnyKey.Visible = value; }
           this.OnAllowChangeFindStyleChanged(); }}}
