@@ -591,7 +591,7 @@ namespace AlnoLin.Printing
             set
             {
                 this.m_VerticalMillimeters = value;
-                PointF pm_ImageFromRes = new PointF(this.HorizontalMillimeters, this.VerticalMillimeters);
+                PointF pm_ImageFromRes = new PointF((this.HorizontalActual / 100f) * 25.4f, this.VerticalMillimeters);
                 PointF tf = CalcDimension(pm_ImageFromRes, this.ImageFromResolution, GraphicsMetricUnit.Millimeters, GraphicsMetricUnit.ActualPixels);
                 this.m_HorizontalActual = Field.ToInt32(tf.X);
                 this.m_VerticalActual = Field.ToInt32(tf.Y);
