@@ -88,5 +88,36 @@ namespace AlnoLin.Tests
                 Directory.Delete(folder, true);
             }
         }
+
+        [Fact]
+        public void SettingOneSideInMillimetresKeepsTheOtherSide()
+        {
+            var size = new Dimension(829, 1100);
+            size.SetHorizontalMetricUnitValue(200f, GraphicsMetricUnit.Millimeters);
+            Assert.Equal(1100, size.VerticalActual);
+
+            size = new Dimension(829, 1100);
+            size.SetVerticalMetricUnitValue(280f, GraphicsMetricUnit.Millimeters);
+            Assert.Equal(829, size.HorizontalActual);
+        }
+
+        [Fact]
+        public void DisposingTheLayoutCollectionsClearsTheirSlots()
+        {
+            var items = new ReportItemsCollection();
+            items.Add(new ReportItem(0, 0, ReportItemSource.Text));
+            items.Dispose();
+            Assert.Null(items[0]);
+
+            var columns = new UserColumnCollection();
+            columns.Add(new UserColumn("Total"));
+            columns.Dispose();
+            Assert.Null(columns[0]);
+
+            var printItems = new PrintItemCollection();
+            printItems.Add("Title");
+            printItems.Dispose();
+            Assert.Null(printItems[0]);
+        }
     }
 }
