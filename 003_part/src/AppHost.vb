@@ -628,8 +628,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(cosi))
     End Function
 
-    Friend Shared Function cosy() As BulkUpdateForm
-        Return CType(Instance(NameOf(cosy), Function() New BulkUpdateForm()), BulkUpdateForm)
+    Friend Shared Function GetBulkUpdateForm() As BulkUpdateForm
+        Return CType(Instance(NameOf(GetBulkUpdateForm), Function() New BulkUpdateForm()), BulkUpdateForm)
     End Function
 
     Friend Shared Function cotd() As Form

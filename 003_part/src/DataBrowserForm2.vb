@@ -378,13 +378,13 @@ Public NotInheritable Class DataBrowserForm2
     End Sub
 
     Private Sub ShowFormItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowFormItem.ItemClick
-        CType(AppHost.AppHost.cosy(), Form).Show(Me)
+        AppHost.AppHost.GetBulkUpdateForm().Show(Me)
     End Sub
 
 #End Region
 
     Private Sub ShowFormMenuItem_Click(sender As Object, e As EventArgs) Handles ShowFormMenuItem.Click
-        CType(AppHost.AppHost.cosy(), Form).Show(Me)
+        AppHost.AppHost.GetBulkUpdateForm().Show(Me)
     End Sub
 
 End Class
