@@ -680,8 +680,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(couh))
     End Function
 
-    Friend Shared Function cour() As TextReplaceForm
-        Return CType(Instance(NameOf(cour), Function() New TextReplaceForm()), TextReplaceForm)
+    Friend Shared Function GetTextReplaceForm() As TextReplaceForm
+        Return CType(Instance(NameOf(GetTextReplaceForm), Function() New TextReplaceForm()), TextReplaceForm)
     End Function
 
     Friend Shared Function cout() As Form

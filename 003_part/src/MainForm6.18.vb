@@ -127,9 +127,8 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub ShowFirstForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button616.ItemClick
         Try
-            ' Show(Me) makes this form the owner. If the returned object is not a Form, the cast
-            ' throws and the empty Catch hides it.
-            CType(AppHost.AppHost.cour(), Form).Show(Me)
+            ' Show(Me) makes this form the owner.
+            AppHost.AppHost.GetTextReplaceForm().Show(Me)
 
 
         Catch

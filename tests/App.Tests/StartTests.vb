@@ -17,8 +17,8 @@ Public Class StartTests
             End Sub)
     End Sub
 
-    ' A main-menu item whose accessor (AppHost.cour) names a form of the source opens that form, not
-    ' a plain window: TextReplaceForm, owned by the window, in the slot its Load fills.
+    ' A main-menu item whose accessor (AppHost.GetTextReplaceForm) names a form of the source opens
+    ' that form, not a plain window: TextReplaceForm, owned by the window, in the slot its Load fills.
     <Fact>
     Public Sub MenuItemOpensTheFormItsAccessorNames()
         ClickMenuItem("ShowFirstForm",
