@@ -592,8 +592,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coqz))
     End Function
 
-    Friend Shared Function cori() As QuotientForm
-        Return CType(Instance(NameOf(cori), Function() New QuotientForm()), QuotientForm)
+    Friend Shared Function GetQuotientForm() As QuotientForm
+        Return CType(Instance(NameOf(GetQuotientForm), Function() New QuotientForm()), QuotientForm)
     End Function
 
     Friend Shared Function cork() As Form

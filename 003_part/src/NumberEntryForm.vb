@@ -443,7 +443,7 @@ Public Class NumberEntryForm
     End Sub
 
     Private Sub SimpleButton50_Click(sender As Object, e As EventArgs) Handles SimpleButton50.Click
-        AppHost.AppHost.cori().Show(Me)
+        AppHost.AppHost.GetQuotientForm().Show(Me)
     End Sub
 
 
