@@ -112,7 +112,7 @@ Partial Public NotInheritable Class AppHost
         Return My.Forms.OptionsForm2
     End Function
 
-    Friend Shared Function corv() As OptionsForm2
+    Friend Shared Function GetOptionsForm() As OptionsForm2
         Return My.Forms.OptionsForm2
     End Function
 

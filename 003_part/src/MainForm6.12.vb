@@ -220,9 +220,9 @@ Partial Public NotInheritable Class AppHost
     ''' </summary>
     Private Sub OpenCorvWindowWithWaitCursor(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CorvWindowButton.ItemClick
         Me.Cursor = Cursors.WaitCursor
-        ' corv is a shared instance, not a new form. It is added as an owned window only when
-        ' ActivateOwnedForm finds no existing match.
-        If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143172880)) Then : Me.AddOwnedForm(AppHost.AppHost.corv) : AppHost.AppHost.corv.Show() : End If
+        ' GetOptionsForm is a shared instance, not a new form. It is added as an owned window only
+        ' when ActivateOwnedForm finds no existing match.
+        If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143172880)) Then : Me.AddOwnedForm(AppHost.AppHost.GetOptionsForm) : AppHost.AppHost.GetOptionsForm.Show() : End If
         Me.Cursor = Cursors.Arrow
     End Sub
     Private Sub OpenKfFormWithSplash(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles Button438.ItemClick
