@@ -98,12 +98,7 @@ Partial Public NotInheritable Class AppHost
         Return CType(Instance(NameOf(DetailForm), Function() New AllocationForm3()), AllocationForm3)
     End Function
 
-    ' These open under the same ActivateOwnedForm key as the settings window.
     Friend Shared Function GetSetupForm() As SettingsForm
-        Return My.Forms.SettingsForm
-    End Function
-
-    Friend Shared Function covd() As SettingsForm
         Return My.Forms.SettingsForm
     End Function
 

@@ -70,8 +70,8 @@ Partial Public NotInheritable Class AppHost
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143481793)) Then
                 ' The child is made an owned form before Show, so it stays above this window and
                 ' closes and minimizes with it.
-                MyBase.AddOwnedForm(AppHost.AppHost.covd())
-                AppHost.AppHost.covd().Show()
+                MyBase.AddOwnedForm(AppHost.AppHost.GetSettingsForm())
+                AppHost.AppHost.GetSettingsForm().Show()
             End If
         Catch
         Finally
