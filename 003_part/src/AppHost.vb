@@ -539,8 +539,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(copt))
     End Function
 
-    Friend Shared Function copz() As Form
-        Return Plain(NameOf(copz))
+    Friend Shared Function GetReferenceGroupForm() As Form
+        Return Plain(NameOf(GetReferenceGroupForm))
     End Function
 
     Friend Shared Function coqe() As Form

@@ -36,7 +36,7 @@ Partial Public NotInheritable Class EntryEditForm3
         UpperEdit.Text = AppHelper.BrowseForFolderUntilValid(UpperEdit.Text)
     End Sub
     Private Sub OpenHostButton_Click(sender As Object, e As EventArgs) Handles OpenHostButton.Click
-        AppHost.AppHost.copz().Show(Me)
+        AppHost.AppHost.GetReferenceGroupForm().Show(Me)
     End Sub
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Try
