@@ -35,7 +35,7 @@ Partial Public NotInheritable Class AppHost
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            CType(AppHost.AppHost.coqy(), Form).Show(Me)
+            AppHost.AppHost.coqy().Show(Me)
         Catch ex As Exception
         Finally
             SplashScreenManager.CloseForm(False)
@@ -44,11 +44,11 @@ Partial Public NotInheritable Class AppHost
 
 
     Private Sub OpenUtilityForm2(sender As Object, e As ItemClickEventArgs) Handles Button596.ItemClick
-        CType(AppHost.AppHost.coqx(), Form).Show(Me)
+        AppHost.AppHost.coqx().Show(Me)
     End Sub
 
     Private Sub OpenUtilityForm3(sender As Object, e As ItemClickEventArgs) Handles Button597.ItemClick
-        CType(AppHost.AppHost.coqz(), Form).Show(Me)
+        AppHost.AppHost.coqz().Show(Me)
     End Sub
 
     Private Sub OpenReportFilter(sender As Object, e As ItemClickEventArgs) Handles Button598.ItemClick
@@ -130,16 +130,14 @@ Partial Public NotInheritable Class AppHost
         Try
             ' There is no wait screen and no ActivateOwnedForm check here. Whatever cosg returns
             ' is shown with this window as owner on every click, and any failure is discarded.
-            Dim frm As Form = CType(AppHost.AppHost.cosg(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.cosg().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub OpenUtilityForm5(sender As Object, e As ItemClickEventArgs) Handles Button604.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.coqi(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.coqi().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
@@ -162,8 +160,7 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub OpenUtilityForm6(sender As Object, e As ItemClickEventArgs) Handles Button605.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.cotm(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.cotm().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
@@ -230,8 +227,7 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub OpenUtilityForm7(sender As Object, e As ItemClickEventArgs) Handles Button607.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.covq(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.covq().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
@@ -246,8 +242,7 @@ Partial Public NotInheritable Class AppHost
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            Dim frm As Form = CType(AppHost.AppHost.coql(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.coql().Show(Me)
         Catch ex As Exception
         Finally
             SplashScreenManager.CloseForm(False)
@@ -256,8 +251,7 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub OpenUtilityForm9(sender As Object, e As ItemClickEventArgs) Handles Button609.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.cosi(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.cosi().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
@@ -299,8 +293,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub OpenUtilityForm10(sender As Object, e As ItemClickEventArgs) Handles Button613.ItemClick
-        Dim frm As Form = CType(AppHost.AppHost.cosi(), Form)
-        frm.Show(Me)
+        AppHost.AppHost.cosi().Show(Me)
     End Sub
 
     Private Sub OpenUtilityForm11(sender As Object, e As ItemClickEventArgs) Handles Button36.ItemClick
@@ -308,8 +301,8 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143616746)) = False Then
-                AddOwnedForm(CType(AppHost.AppHost.cove(), Form))
-                CType(AppHost.AppHost.cove(), Form).Show()
+                AddOwnedForm(AppHost.AppHost.cove())
+                AppHost.AppHost.cove().Show()
             End If
         Catch ex As Exception
         Finally
@@ -435,8 +428,7 @@ Partial Public NotInheritable Class AppHost
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            Dim frm As Form = CType(AppHost.AppHost.corm(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.corm().Show(Me)
         Catch ex As Exception
         Finally
             SplashScreenManager.CloseForm(False)
@@ -464,8 +456,7 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub OpenUtilityForm13(sender As Object, e As ItemClickEventArgs) Handles Button59.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.coro(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.coro().Show(Me)
 
         Catch ex As Exception
         End Try
@@ -473,16 +464,14 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub OpenUtilityForm14(sender As Object, e As ItemClickEventArgs) Handles Button60.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.coto(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.coto().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub OpenUtilityForm15(sender As Object, e As ItemClickEventArgs) Handles Button61.ItemClick
         Try
-            Dim frm As Form = CType(AppHost.AppHost.cotn(), Form)
-            frm.Show(Me)
+            AppHost.AppHost.cotn().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
@@ -492,8 +481,8 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143616008)) = False Then
-                AddOwnedForm(CType(AppHost.AppHost.covf(), Form))
-                CType(AppHost.AppHost.covf(), Form).Show()
+                AddOwnedForm(AppHost.AppHost.covf())
+                AppHost.AppHost.covf().Show()
             End If
         Catch ex As Exception
         Finally
@@ -560,8 +549,8 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143616084)) = False Then
-                AddOwnedForm(CType(AppHost.AppHost.covb(), Form))
-                CType(AppHost.AppHost.covb(), Form).Show()
+                AddOwnedForm(AppHost.AppHost.covb())
+                AppHost.AppHost.covb().Show()
             End If
         Catch ex As Exception
         Finally

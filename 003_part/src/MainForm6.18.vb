@@ -140,7 +140,7 @@ Partial Public NotInheritable Class AppHost
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            CType(AppHost.AppHost.corn(), Form).Show(Me)
+            AppHost.AppHost.corn().Show(Me)
         Catch
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class AppHost
 
 
         Try
-            CType(AppHost.AppHost.cotv(), Form).Show(Me)
+            AppHost.AppHost.cotv().Show(Me)
         Catch
         End Try
     End Sub
