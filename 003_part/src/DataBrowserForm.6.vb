@@ -44,7 +44,7 @@ Partial Public NotInheritable Class DataBrowserForm
 
             ' Every later exit, including the early returns and the Catch, passes through the
             ' Finally that closes this wait form.
-            SplashScreenManager.ShowForm(CType(AppHost.AppHost.MainForm(), Form), GetType(WaitForm), True, True, False)
+            SplashScreenManager.ShowForm(AppHost.AppHost.MainForm(), GetType(WaitForm), True, True, False)
 
             If InvoiceId <= 0 Then
                 StatusText = "Id Fattura non valido"

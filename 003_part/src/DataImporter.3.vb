@@ -87,7 +87,7 @@ Partial Module DataImporter
             progressBar.Properties.Maximum = source.Tables(CallerVerifier.GetString2(-1144103012)).Rows.Count
             progressBar.Properties.Minimum = 0
             progressBar.EditValue = 0
-            SplashScreenManager.ShowForm(CType(AppHost.AppHost.AppHost(), Form), GetType(WaitForm), True, True, False)
+            SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             For Each sourceRow As DataRow In source.Tables(CallerVerifier.GetString2(-1144103012)).Rows
                 ' The step is taken when a row starts, so the bar counts rows begun, not rows
                 ' finished.

@@ -623,7 +623,7 @@ Partial Module DataImporter
     Public Function ConvertTextToDataSet(ByVal memo As MemoEdit, ByVal showErrors As Boolean, ByVal name As String) As DataSet
 
         Try
-            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(CType(AppHost.AppHost.AppHost(), Form), GetType(WaitForm), True, True, False)
+            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
 
             ExportFolder = AppHelper.GetOrCreateFolder()
 
@@ -740,7 +740,7 @@ Partial Module DataImporter
     Public Function ConvertTextToAlternateDataSet(ByVal memo As MemoEdit, ByVal showErrors As Boolean, ByVal name As String) As DataSet
 
         Try
-            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(CType(AppHost.AppHost.AppHost(), Form), GetType(WaitForm), True, True, False)
+            DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
 
             ExportFolder = AppHelper.GetOrCreateFolder()
 

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class OptionsForm3
     ''' </summary>
     Private Sub ShowLinkedForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            CType(AppHost.AppHost.GetFormInstance(), Form).Show(Me)
+            AppHost.AppHost.GetFormInstance().Show(Me)
         Catch ex As Exception
         End Try
     End Sub
