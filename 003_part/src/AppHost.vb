@@ -98,12 +98,7 @@ Partial Public NotInheritable Class AppHost
         Return CType(Instance(NameOf(DetailForm), Function() New AllocationForm3()), AllocationForm3)
     End Function
 
-    ' These open under the same ActivateOwnedForm key as the settings window.
     Friend Shared Function GetSetupForm() As SettingsForm
-        Return My.Forms.SettingsForm
-    End Function
-
-    Friend Shared Function covd() As SettingsForm
         Return My.Forms.SettingsForm
     End Function
 
@@ -112,7 +107,7 @@ Partial Public NotInheritable Class AppHost
         Return My.Forms.OptionsForm2
     End Function
 
-    Friend Shared Function corv() As OptionsForm2
+    Friend Shared Function GetOptionsForm() As OptionsForm2
         Return My.Forms.OptionsForm2
     End Function
 
@@ -544,8 +539,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(copt))
     End Function
 
-    Friend Shared Function copz() As Form
-        Return Plain(NameOf(copz))
+    Friend Shared Function GetReferenceGroupForm() As Form
+        Return Plain(NameOf(GetReferenceGroupForm))
     End Function
 
     Friend Shared Function coqe() As Form
@@ -592,8 +587,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coqz))
     End Function
 
-    Friend Shared Function cori() As QuotientForm
-        Return CType(Instance(NameOf(cori), Function() New QuotientForm()), QuotientForm)
+    Friend Shared Function GetQuotientForm() As QuotientForm
+        Return CType(Instance(NameOf(GetQuotientForm), Function() New QuotientForm()), QuotientForm)
     End Function
 
     Friend Shared Function cork() As Form
@@ -628,8 +623,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(cosi))
     End Function
 
-    Friend Shared Function cosy() As BulkUpdateForm
-        Return CType(Instance(NameOf(cosy), Function() New BulkUpdateForm()), BulkUpdateForm)
+    Friend Shared Function GetBulkUpdateForm() As BulkUpdateForm
+        Return CType(Instance(NameOf(GetBulkUpdateForm), Function() New BulkUpdateForm()), BulkUpdateForm)
     End Function
 
     Friend Shared Function cotd() As Form
@@ -680,8 +675,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(couh))
     End Function
 
-    Friend Shared Function cour() As TextReplaceForm
-        Return CType(Instance(NameOf(cour), Function() New TextReplaceForm()), TextReplaceForm)
+    Friend Shared Function GetTextReplaceForm() As TextReplaceForm
+        Return CType(Instance(NameOf(GetTextReplaceForm), Function() New TextReplaceForm()), TextReplaceForm)
     End Function
 
     Friend Shared Function cout() As Form

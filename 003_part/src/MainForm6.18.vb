@@ -127,9 +127,8 @@ Partial Public NotInheritable Class AppHost
 
     Private Sub ShowFirstForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button616.ItemClick
         Try
-            ' Show(Me) makes this form the owner. If the returned object is not a Form, the cast
-            ' throws and the empty Catch hides it.
-            CType(AppHost.AppHost.cour(), Form).Show(Me)
+            ' Show(Me) makes this form the owner.
+            AppHost.AppHost.GetTextReplaceForm().Show(Me)
 
 
         Catch
@@ -141,7 +140,7 @@ Partial Public NotInheritable Class AppHost
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            CType(AppHost.AppHost.corn(), Form).Show(Me)
+            AppHost.AppHost.corn().Show(Me)
         Catch
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -153,7 +152,7 @@ Partial Public NotInheritable Class AppHost
 
 
         Try
-            CType(AppHost.AppHost.cotv(), Form).Show(Me)
+            AppHost.AppHost.cotv().Show(Me)
         Catch
         End Try
     End Sub
