@@ -1181,7 +1181,7 @@ Public NotInheritable Class ImportService
         Try
             Dim dtrRow As DataRow
 
-            dtrRow = ServiceRegistry.GetSlot33().asnm.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetSlot33().UnitsTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144216597)))
@@ -1207,7 +1207,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnn.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetSlot33().TaxesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144246894)))
@@ -1220,7 +1220,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asno.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetSlot33().CurrenciesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144122413)))
@@ -1233,7 +1233,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnp.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetSlot33().SuppliersTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1143020910)))
@@ -1246,7 +1246,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnp.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetSlot33().SuppliersTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144295887)))
@@ -1259,7 +1259,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnp.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetSlot33().SuppliersTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return 0
 
             Return CInt(dtrRow(CallerVerifier.GetString2(-1143736097)))
@@ -1278,7 +1278,7 @@ Public NotInheritable Class ImportService
             dtrRow = ServiceRegistry.GetSlot33().asnk.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Exit Sub
 
-            dtrProylieseis = ServiceRegistry.GetSlot33().asnm.Rows.Find(dtrRow(CallerVerifier.GetString2(-1144854105)))
+            dtrProylieseis = ServiceRegistry.GetSlot33().UnitsTable.Rows.Find(dtrRow(CallerVerifier.GetString2(-1144854105)))
             If dtrProylieseis Is Nothing Then Exit Sub
 
             lProyliesID = CInt(dtrRow(CallerVerifier.GetString2(-1144854105)))
@@ -1551,7 +1551,7 @@ Public NotInheritable Class ImportService
 
             Dim bl As Boolean
 
-            For Each dtrCopy In ServiceRegistry.GetSlot33().asnq.Rows
+            For Each dtrCopy In ServiceRegistry.GetSlot33().PaymentsTable.Rows
                 bl = False
                 ' A Nothing id list selects every copy row. A copy also needs both a printer and a
                 ' report file, or it is skipped.

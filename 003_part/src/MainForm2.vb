@@ -433,31 +433,6 @@ Partial Public NotInheritable Class MainForm2
             Return CategoriesTable
         End Get
     End Property
-    Friend ReadOnly Property asnm As DataTable
-        Get
-            Return UnitsTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnn As DataTable
-        Get
-            Return TaxesTable
-        End Get
-    End Property
-    Friend ReadOnly Property asno As DataTable
-        Get
-            Return CurrenciesTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnp As DataTable
-        Get
-            Return SuppliersTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnq As DataTable
-        Get
-            Return PaymentsTable
-        End Get
-    End Property
     Friend ReadOnly Property arzy As Boolean
         Get
             Return RequireApproval
