@@ -169,7 +169,7 @@ Public NotInheritable Class ImportService
                 Return False
             End If
             If CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144099316) Then
-                If ServiceRegistry.GetSlot33().arzy And dtbMain.Rows(0)(CallerVerifier.GetString2(-1144396810)) = 0 Then
+                If ServiceRegistry.GetSlot33().RequireApproval And dtbMain.Rows(0)(CallerVerifier.GetString2(-1144396810)) = 0 Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144742890)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If

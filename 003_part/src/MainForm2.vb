@@ -421,7 +421,7 @@ Partial Public NotInheritable Class MainForm2
     Public txtRabota As New DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
-    ''' The names other code gives this form's grid view, lookup tables and approval switch.
+    ''' The names other code gives this form's grid view and its first lookup table.
     ''' </summary>
     Friend ReadOnly Property MainView As DevExpress.XtraGrid.Views.Grid.GridView
         Get
@@ -431,11 +431,6 @@ Partial Public NotInheritable Class MainForm2
     Friend ReadOnly Property asnk As DataTable
         Get
             Return CategoriesTable
-        End Get
-    End Property
-    Friend ReadOnly Property arzy As Boolean
-        Get
-            Return RequireApproval
         End Get
     End Property
 
