@@ -81,7 +81,7 @@ Partial Public NotInheritable Class GridHelper
 		Try
 			' Binding proceeds only when both checks on sSql give the same result; otherwise a
 			' message is shown and the current DataSource is left as it was.
-			If Not (TextUtil.bvee(sSql, CallerVerifier.GetString2(-1144074022)) = TextUtil.bvee(sSql, CallerVerifier.GetString2(-1144100262))) Then
+			If Not (TextUtil.CountInnerParts(sSql, CallerVerifier.GetString2(-1144074022)) = TextUtil.CountInnerParts(sSql, CallerVerifier.GetString2(-1144100262))) Then
 				XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144507319)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 				Exit Sub
 			End If

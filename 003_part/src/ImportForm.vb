@@ -140,7 +140,7 @@ Public NotInheritable Class ImportForm
 
                         fararr = s4.Split(CChar(IIf(ModeLookUp.EditValue = 2, CallerVerifier.GetString2(-1144028248), IIf(ToggleCheckBox.Checked, ControlChars.Tab, CallerVerifier.GetString2(-1144028248)))))
 
-                        If Not TextUtil.bvee(fararr) Then
+                        If Not TextUtil.AreAllEmpty(fararr) Then
 
                             Dim dr As DataRow = dt.NewRow
 

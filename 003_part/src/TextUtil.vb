@@ -110,14 +110,6 @@ Public NotInheritable Class TextUtil
         Return CountInnerParts(text, separator)
     End Function
 
-    Public Shared Function bvee(ByVal text As String, ByVal separator As String) As Integer
-        Return CountInnerParts(text, separator)
-    End Function
-
-    Public Shared Function bvee(ByVal values As String()) As Boolean
-        Return AreAllEmpty(values)
-    End Function
-
     Public Shared Function AreAllBlank(ByVal values As String()) As Boolean
         Return AreAllEmpty(values)
     End Function
