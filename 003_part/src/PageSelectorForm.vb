@@ -78,7 +78,7 @@ Public NotInheritable Class PageSelectorForm
         FormLauncher.SaveFormBounds(Me)
     End Sub
 
-    Private Sub relo()
+    Private Sub LoadData()
         ' Adds the tick column to the loaded table. With AllowDBNull False and DefaultValue False,
         ' every row starts unticked and never holds DBNull, so the "= True" tests elsewhere always
         ' get a value to compare.
@@ -104,7 +104,7 @@ Public NotInheritable Class PageSelectorForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 950, 750)
-            relo()
+            LoadData()
             ' Row count captured right after loading. Apply compares it with the count shown in
             ' RowCountItem to decide btn.TabIndex.
             NrTotalFiltrRand = GridView.DataRowCount
