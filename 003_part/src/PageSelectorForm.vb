@@ -92,7 +92,7 @@ Public NotInheritable Class PageSelectorForm
         GridControl.DataSource = dt.DefaultView
     End Sub
 
-    Private Sub caz()
+    Private Sub LockColumns()
         ' Makes every column read-only. Load must call this before it re-enables editing on the
         ' tick column, or that column is locked as well.
         For i = 0 To GridView.Columns.Count - 1
@@ -119,7 +119,7 @@ Public NotInheritable Class PageSelectorForm
             AutoFilterItem_CheckedChanged(Nothing, Nothing)
             SelectMultipleItem_CheckedChanged(Nothing, Nothing)
             MultiSelectCheckItem_CheckedChanged(Nothing, Nothing)
-            caz()
+            LockColumns()
             GridView.Columns(CallerVerifier.GetString2(-1144258481)).OptionsColumn.AllowEdit = True
             GridView.Columns(CallerVerifier.GetString2(-1144258481)).Fixed = FixedStyle.Left
             GridView.Columns(CallerVerifier.GetString2(-1144258481)).AppearanceCell.BackColor = Color.LightPink
