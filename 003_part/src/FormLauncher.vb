@@ -120,11 +120,6 @@ Partial Module FormLauncher
         End Get
     End Property
 
-    ''' <summary>The name the document import uses for SaveEntryLine.</summary>
-    Public Function obi(insertCommand As SqlCommand, ByVal lookupCommand As SqlCommand, settings As FormatSettings) As FlagHolder
-        Return SaveEntryLine(insertCommand, lookupCommand, settings)
-    End Function
-
     ''' <summary>
     ''' Writes a posted document's line into the accounts register through the prepared item
     ''' command. Its code is not in the source, so the entry is not written: it fails with that

@@ -734,9 +734,9 @@ Public NotInheritable Class ImportForm
                                         Exit For
                                     Else
 
-                                        ' Each detail line is written through FormLauncher.obi,
-                                        ' and then ReplaceAllocations runs for the same new
-                                        ' document.
+                                        ' Each detail line is written through
+                                        ' FormLauncher.SaveEntryLine, and then ReplaceAllocations
+                                        ' runs for the same new document.
                                         For Each drrp As DataRowView In dv
                                             record.odx(drrp.Row)
                                             record.odx(newId)
@@ -748,7 +748,7 @@ Public NotInheritable Class ImportForm
                                             record.oee(CInt(drrp.Item(CallerVerifier.GetString2(-1144127086))))
                                             record.oea(String.Empty)
 
-                                            Dim result As FormLauncher.FlagHolder = FormLauncher.obi(updateCmd, readCmd, record)
+                                            Dim result As FormLauncher.FlagHolder = FormLauncher.SaveEntryLine(updateCmd, readCmd, record)
 
                                             If Not result.odb() Then
                                                 Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.cnmf(), code), ErrorView, Nothing, String.Empty, False)
