@@ -356,14 +356,6 @@ Partial Module FormLauncher
             Caption = value
         End Sub
 
-        Public Function odb() As Boolean
-            Return IsActive
-        End Function
-
-        Public Function cnmf() As String
-            Return Caption
-        End Function
-
         Public ReadOnly Property Succeeded As Boolean
             Get
                 Return IsActive

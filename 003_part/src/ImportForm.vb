@@ -750,9 +750,9 @@ Public NotInheritable Class ImportForm
 
                                             Dim result As FormLauncher.FlagHolder = FormLauncher.SaveEntryLine(updateCmd, readCmd, record)
 
-                                            If Not result.odb() Then
-                                                Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.cnmf(), code), ErrorView, Nothing, String.Empty, False)
-                                                MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.cnmf(), code))
+                                            If Not result.Succeeded Then
+                                                Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.ErrorMessage, code), ErrorView, Nothing, String.Empty, False)
+                                                MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.ErrorMessage, code))
                                                 Call transaction.Rollback()
                                                 res = False
                                                 ' Exit For leaves only this inner loop. The check
@@ -761,7 +761,7 @@ Public NotInheritable Class ImportForm
                                             End If
                                             result = FormLauncher.ReplaceAllocations(newId, readCmd, docType, nextNumber, False)
 
-                                            If Not result.odb() Then
+                                            If Not result.Succeeded Then
                                                 Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280529), code), ErrorView, Nothing, String.Empty, False)
                                                 MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280529), code))
                                                 Call transaction.Rollback()
