@@ -415,8 +415,8 @@ Partial Module FormLauncher
         Public Property Esodo_Dian As Integer
 
         ' The values of one entry line that SaveEntryLine writes, read through the accessors below.
-        ' The document import sets them through setters whose names are all that is left of them
-        ' (odx, ody, ...): each is joined to the value its argument's type and order fit.
+        ' The document import sets them through the setters at the end, each joined to the value
+        ' its argument's type and order fit.
         Private _priceListRow As DataRow
         Private _customerId, _priceListId, _vatSource, _categoryId, _entryNumber, _chequeDate, _chequeNumber, _bankId, _safeId, _affairId, _projectId As Integer
         Private _descriptionSuffix As String = String.Empty
@@ -487,34 +487,31 @@ Partial Module FormLauncher
             Return _customerLanguage
         End Function
 
-        ' The import's setters: the price list row and the new document's number, the line's
-        ' category and customer, its quantity, VAT rate and amount, whether the price includes VAT,
-        ' and the description suffix.
-        Public Sub odx(ByVal row As DataRow)
-            _priceListRow = row
-        End Sub
-        Public Sub odx(ByVal documentNumber As Integer)
+        ' The import's setters (besides SetPriceListRow above): the new document's number, the
+        ' line's category and customer, its quantity, VAT rate and amount, whether the price
+        ' includes VAT, and the description suffix.
+        Public Sub SetEntryNumber(ByVal documentNumber As Integer)
             _entryNumber = documentNumber
         End Sub
-        Public Sub ody(ByVal category As Integer)
+        Public Sub SetCategoryId(ByVal category As Integer)
             _categoryId = category
         End Sub
-        Public Sub odx(ByVal lineQuantity As Decimal)
+        Public Sub SetQuantity(ByVal lineQuantity As Decimal)
             _quantity = lineQuantity
         End Sub
-        Public Sub ody(ByVal vatRate As Decimal)
+        Public Sub SetVatRateOverride(ByVal vatRate As Decimal)
             _vatRateOverride = vatRate
         End Sub
-        Public Sub ody(ByVal includesVat As Boolean)
+        Public Sub SetPriceIncludesVat(ByVal includesVat As Boolean)
             _priceIncludesVat = includesVat
         End Sub
-        Public Sub odz(ByVal lineAmount As Decimal)
+        Public Sub SetAmount(ByVal lineAmount As Decimal)
             _amount = lineAmount
         End Sub
-        Public Sub oee(ByVal customer As Integer)
+        Public Sub SetCustomerId(ByVal customer As Integer)
             _customerId = customer
         End Sub
-        Public Sub oea(ByVal suffix As String)
+        Public Sub SetDescriptionSuffix(ByVal suffix As String)
             _descriptionSuffix = suffix
         End Sub
     End Class

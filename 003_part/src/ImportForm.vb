@@ -738,15 +738,15 @@ Public NotInheritable Class ImportForm
                                         ' FormLauncher.SaveEntryLine, and then ReplaceAllocations
                                         ' runs for the same new document.
                                         For Each drrp As DataRowView In dv
-                                            record.odx(drrp.Row)
-                                            record.odx(newId)
-                                            record.ody(CInt(drrp.Item(CallerVerifier.GetString2(-1144315611))))
-                                            record.odx(CDec(drrp.Item(CallerVerifier.GetString2(-1144126548))))
-                                            record.ody(CDec(drrp.Item(CallerVerifier.GetString2(-1144113078))))
-                                            record.ody(True)
-                                            record.odz(CDec(drrp.Item(CallerVerifier.GetString2(-1144125052))))
-                                            record.oee(CInt(drrp.Item(CallerVerifier.GetString2(-1144127086))))
-                                            record.oea(String.Empty)
+                                            record.SetPriceListRow(drrp.Row)
+                                            record.SetEntryNumber(newId)
+                                            record.SetCategoryId(CInt(drrp.Item(CallerVerifier.GetString2(-1144315611))))
+                                            record.SetQuantity(CDec(drrp.Item(CallerVerifier.GetString2(-1144126548))))
+                                            record.SetVatRateOverride(CDec(drrp.Item(CallerVerifier.GetString2(-1144113078))))
+                                            record.SetPriceIncludesVat(True)
+                                            record.SetAmount(CDec(drrp.Item(CallerVerifier.GetString2(-1144125052))))
+                                            record.SetCustomerId(CInt(drrp.Item(CallerVerifier.GetString2(-1144127086))))
+                                            record.SetDescriptionSuffix(String.Empty)
 
                                             Dim result As FormLauncher.FlagHolder = FormLauncher.SaveEntryLine(updateCmd, readCmd, record)
 
