@@ -40,7 +40,7 @@ Partial Class DataEditorForm
             End If
             ' Printing needs a successful import, so with import unchecked nothing is printed.
             If processSucceeded And chkPrint.Checked Then
-                ReportContext.PrintJobRunner.ylx(Me, ParentId, False, False, True, 0D, 0D, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
+                ReportContext.PrintJobRunner.RunPrintJob(Me, ParentId, False, False, True, 0D, 0D, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
                 picStatus.Image = ImageResources.GetBitmap1113()
                 Refresh()
                 If ServiceRegistry.GetSlot33() IsNot Nothing Then ServiceRegistry.GetSlot33().RefreshReport()

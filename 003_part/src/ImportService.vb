@@ -220,7 +220,7 @@ Public NotInheritable Class ImportService
     Public Shared Sub ShowGridForm(ByVal lKinisiID As Integer, ByVal frmF As XtraForm)
         Try
             If lKinisiID > 0 Then
-                ReportContext.PrintJobRunner.ylx(frmF, lKinisiID, False, False, False, 0D, 0D, True, True, False, True, String.Empty, String.Empty, 0, Nothing)
+                ReportContext.PrintJobRunner.RunPrintJob(frmF, lKinisiID, False, False, False, 0D, 0D, True, True, False, True, String.Empty, String.Empty, 0, Nothing)
             End If
         Catch ex As Exception
             SplashScreenManager.CloseForm(False)

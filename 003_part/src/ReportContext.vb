@@ -710,10 +710,6 @@ Partial Public NotInheritable Class ReportContext
             RunPrintJobOperation(form, documentId, saveXml, isReprint, showMessages, firstAmount, secondAmount, sendToPrinter, saveToFile, notify, exportOption, printerName, exportFolder, copies, logView)
         End Sub
 
-        Public Shared Sub ylx(form As XtraForm, documentId As Integer, saveXml As Boolean, isReprint As Boolean, showMessages As Boolean, firstAmount As Decimal, secondAmount As Decimal, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean, exportOption As Boolean, printerName As String, exportFolder As String, copies As Byte, logView As GridView)
-            RunPrintJobOperation(form, documentId, saveXml, isReprint, showMessages, firstAmount, secondAmount, sendToPrinter, saveToFile, notify, exportOption, printerName, exportFolder, copies, logView)
-        End Sub
-
         ''' <summary>
         ''' This is an Async Sub, so callers cannot await it or see its result. The visible signals
         ''' are the alerts and the button being re-enabled in Finally. All exceptions are caught
