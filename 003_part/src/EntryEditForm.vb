@@ -202,7 +202,7 @@ Public Class EntryEditForm
             SaveButton.Enabled = False
             If savepayments() Then
                 PostingService.UpdatePostingStatus(SuppId, 13)
-                ReportContext.PrintState.yqt(Me, VocId, False, True, True, True, True)
+                ReportContext.PrintState.PrintRecord(Me, VocId, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
                     ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     ' The form closes only when slot 91 exists. The slot 90 call below still runs

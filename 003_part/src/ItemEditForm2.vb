@@ -183,7 +183,7 @@ Public NotInheritable Class ItemEditForm2
 
             If SaveOrder() Then
                 PostingService.UpdatePostingStatus(recordId, 15)
-                ReportContext.PrintState.yqt(Me, newOrderId, False, True, True, True, True)
+                ReportContext.PrintState.PrintRecord(Me, newOrderId, False, True, True, True, True)
 
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
                     ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)

@@ -195,7 +195,7 @@ Public NotInheritable Class PaymentEntryForm
             SaveButton.Enabled = False
             If Irsaliyegeckaydet() = True Then
                 PostingService.UpdatePostingStatus(IrsaliyeID, 14)
-                ReportContext.PrintState.yqt(Me, NewID, False, True, True, True, True)
+                ReportContext.PrintState.PrintRecord(Me, NewID, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
                     ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()

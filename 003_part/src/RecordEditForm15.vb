@@ -156,7 +156,7 @@ Public NotInheritable Class RecordEditForm15
             newRecordId = 0
 
             If SaveRecord() Then
-                ReportContext.PrintState.yqt(Me, newRecordId, False, True, True, True, True)
+                ReportContext.PrintState.PrintRecord(Me, newRecordId, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
                     ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()

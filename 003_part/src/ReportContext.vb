@@ -1288,10 +1288,6 @@ Partial Public NotInheritable Class ReportContext
             Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
         End Sub
 
-        Public Shared Sub yqt(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
-            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
-        End Sub
-
         ''' <summary>The export file name of a copy (PrintJobRunner.BuildExportFileName).</summary>
         Public Shared Function GeneratePdfArchive(ds As DataSet, folder As String, copyIndex As Byte) As String
             Return PrintJobRunner.BuildExportFileName(ds, folder, copyIndex)
