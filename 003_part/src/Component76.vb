@@ -10,7 +10,6 @@ Public NotInheritable Class Component76
 
     Public CanViewPrices As Boolean
     Public ShowPrices As Boolean
-    Public rui As Boolean
     Public ShowCategory As Boolean
     Public ShowContact As Boolean
     Public ShowCustomer As Boolean
