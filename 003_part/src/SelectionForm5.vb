@@ -353,7 +353,7 @@ Public NotInheritable Class SelectionForm5
     ''' 9 the result is 5, separator, 9. Any exception yields an empty string, which the caller
     ''' treats as nothing ticked.
     ''' </summary>
-    Private Function cnvr() As String
+    Private Function GetSelectedIds() As String
         Try
             Dim cn As String = String.Empty
             Dim col As GridColumn = MainGridView.Columns.ColumnByFieldName("Select")
@@ -376,7 +376,7 @@ Public NotInheritable Class SelectionForm5
         Try
             ' Commits an open checkbox edit first; otherwise the tick being edited is not counted.
             MainGridView.CloseEditor()
-            box = cnvr()
+            box = GetSelectedIds()
             If (box.Length = 0) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144310963)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
