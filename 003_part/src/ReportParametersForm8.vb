@@ -168,7 +168,7 @@ Public NotInheritable Class ReportParametersForm8
             End If
 
             Dim dt As New DataTable
-            dt = DataAccess2.FillDataTable(cnvs(), "WorkProcess")
+            dt = DataAccess2.FillDataTable(BuildQuery(), "WorkProcess")
 
             Dim dst As New DataSet
             dst.Tables.Add(dt.Copy())
@@ -208,10 +208,10 @@ Public NotInheritable Class ReportParametersForm8
         End Try
     End Sub
 
-    Private Function cnvs() As String
+    Private Function BuildQuery() As String
 
         If DataAccess.IsDirty Then
-            cnvs = "SELECT a.* FROM dbo.WorkProcess a LEFT JOIN dbo.WorkProcessWay b ON b.process_id = a.id WHERE a.user_id = " & MainMenuHelper.BuildDisplayText("0", "user_id", MainMenuHelper.LoginFlag, String.Empty) &
+            BuildQuery = "SELECT a.* FROM dbo.WorkProcess a LEFT JOIN dbo.WorkProcessWay b ON b.process_id = a.id WHERE a.user_id = " & MainMenuHelper.BuildDisplayText("0", "user_id", MainMenuHelper.LoginFlag, String.Empty) &
                    " AND ((CONVERT(DATE, a.start_safe, 104) BETWEEN CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateUpper.Text) & ", 104) AND CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateLower.Text) &
                    ", 104)) OR (CONVERT(DATE, doc_date, 104) BETWEEN CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateUpper.Text) & ", 104) AND CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateLower.Text) &
                    ", 104)) OR (CONVERT(DATE, a.start_date_way, 104) BETWEEN CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateUpper.Text) & ", 104) AND DATEADD(DAY, 1, CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateLower.Text) &
@@ -232,9 +232,9 @@ Public NotInheritable Class ReportParametersForm8
                    ", 104)) OR (CONVERT(DATETIME, a.delay4, 104) BETWEEN CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateLower.Text) & ", 104) AND CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateUpper.Text) &
                    ", 104)) OR (CONVERT(DATETIME, a.delay5, 104) BETWEEN CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateLower.Text) & ", 104) AND EOMONTH(CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateUpper.Text) &
                    ", 104))) OR (CONVERT(DATETIME, a.delay6, 104) BETWEEN CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateLower.Text) & ", 104) AND EOMONTH(CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateUpper.Text) &
-                   ", 104)))) AND a.state = 1" & IIf(Me.SystemFilterButton.TabIndex = 0, String.Empty, " and a.id in (" & Me.SystemFilterButton.Tag & ")") & " " & cnvt()
+                   ", 104)))) AND a.state = 1" & IIf(Me.SystemFilterButton.TabIndex = 0, String.Empty, " and a.id in (" & Me.SystemFilterButton.Tag & ")") & " " & BuildCategoryFilter()
         Else
-            cnvs = "SELECT a.* FROM dbo.WorkProcess a LEFT JOIN dbo.WorkProcessWay b ON b.process_id = a.id WHERE a.user_id = " & MainMenuHelper.BuildDisplayText("0", "user_id", MainMenuHelper.LoginFlag, String.Empty) &
+            BuildQuery = "SELECT a.* FROM dbo.WorkProcess a LEFT JOIN dbo.WorkProcessWay b ON b.process_id = a.id WHERE a.user_id = " & MainMenuHelper.BuildDisplayText("0", "user_id", MainMenuHelper.LoginFlag, String.Empty) &
                    " AND ((CONVERT(DATE, b.start_safe, 104) BETWEEN CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateUpper.Text) & ", 104) AND CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateLower.Text) &
                    ", 104)) OR (CONVERT(DATE, doc_date, 104) BETWEEN CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateUpper.Text) & ", 104) AND CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateLower.Text) &
                    ", 104)) OR (CONVERT(DATE, b.start_date_way, 104) BETWEEN CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateUpper.Text) & ", 104) AND DATEADD(DAY, 1, CONVERT(DATE, " & AppHelper.FormatQuotedDate(Me.EndDateLower.Text) &
@@ -255,12 +255,12 @@ Public NotInheritable Class ReportParametersForm8
                    ", 104)) OR (CONVERT(DATETIME, b.delay4, 104) BETWEEN CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateLower.Text) & ", 104) AND CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateUpper.Text) &
                    ", 104)) OR (CONVERT(DATETIME, b.delay5, 104) BETWEEN CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateLower.Text) & ", 104) AND EOMONTH(CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateUpper.Text) &
                    ", 104))) OR (CONVERT(DATETIME, b.delay6, 104) BETWEEN CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateLower.Text) & ", 104) AND EOMONTH(CONVERT(DATETIME, " & AppHelper.FormatQuotedDate(Me.StartDateUpper.Text) &
-                   ", 104)))) AND b.state = 1" & IIf(Me.SystemFilterButton.TabIndex = 0, String.Empty, " and a.id in (" & Me.SystemFilterButton.Tag & ")") & " " & cnvt()
+                   ", 104)))) AND b.state = 1" & IIf(Me.SystemFilterButton.TabIndex = 0, String.Empty, " and a.id in (" & Me.SystemFilterButton.Tag & ")") & " " & BuildCategoryFilter()
         End If
 
     End Function
 
-    Private Function cnvt() As String
+    Private Function BuildCategoryFilter() As String
         Try
             Dim ms As String = String.Empty
             Dim ms1 As String = String.Empty
@@ -270,19 +270,19 @@ Public NotInheritable Class ReportParametersForm8
 
             If ms1.Length > 0 And ms.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Kategoriyasiz optsiya tanlash mumkun emas! Kategoriyani tanlang yoki optsiyaga to'g'ri kelmaydi"), TranslationModule.Translate("Xatolik"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                cnvt = String.Empty
+                BuildCategoryFilter = String.Empty
                 Exit Function
             ElseIf ms.Length > 0 Then
-                cnvt = " and a.category" & ms & IIf(Me.StartCheck.Checked, " = 1", " = 0")
+                BuildCategoryFilter = " and a.category" & ms & IIf(Me.StartCheck.Checked, " = 1", " = 0")
             Else
-                cnvt = String.Empty
+                BuildCategoryFilter = String.Empty
                 Exit Function
             End If
             If ms1.Length > 0 Then
-                cnvt = cnvt + (" and b.option" & ms1 & IIf(Me.EndCheck.Checked, " = 1", " = 0"))
+                BuildCategoryFilter = BuildCategoryFilter + (" and b.option" & ms1 & IIf(Me.EndCheck.Checked, " = 1", " = 0"))
             End If
         Catch
-            cnvt = String.Empty
+            BuildCategoryFilter = String.Empty
         End Try
     End Function
 
@@ -308,7 +308,7 @@ Public NotInheritable Class ReportParametersForm8
 
             End If
 
-            DataAccess.ControlTypeName = cnvs()
+            DataAccess.ControlTypeName = BuildQuery()
 
             Dim ParamName As New List(Of String)
             Dim ParamValue As New List(Of String)
