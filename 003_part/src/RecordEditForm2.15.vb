@@ -78,13 +78,13 @@ Partial Public NotInheritable Class RecordEditForm2
                 If i = 1 Then
                     ' DataAccess.BaseUrl holds the column suffix for slot i here, and each slot
                     ' writes the "a", "b", "c", "d" and "e" columns built on it.
-                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.ccax
+                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.SlotSuffix1
                 ElseIf i = 2 Then
-                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.cda
+                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.SlotSuffix2
                 ElseIf i = 3 Then
-                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.ccs
+                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.SlotSuffix3
                 ElseIf i = 4 Then
-                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.cdh
+                    DataAccess.BaseUrl = ReportContext.PrintJobRunner.SlotSuffix4
                 End If
                 With ds.Tables("dv").Rows(0)
                     .BeginEdit()

@@ -1174,10 +1174,10 @@ Partial Public NotInheritable Class ReportContext
         ' suffixes of the four amount slots, and the selected code. The code that loads them is not in
         ' the source, so they keep their defaults.
         Public Shared ccal As Integer
-        Public Shared ccax As String = String.Empty
-        Public Shared cda As String = String.Empty
-        Public Shared ccs As String = String.Empty
-        Public Shared cdh As String = String.Empty
+        Public Shared SlotSuffix1 As String = String.Empty
+        Public Shared SlotSuffix2 As String = String.Empty
+        Public Shared SlotSuffix3 As String = String.Empty
+        Public Shared SlotSuffix4 As String = String.Empty
         Public Shared SelectedCount As Integer
 
         ''' <summary>
