@@ -27,9 +27,9 @@ Public NotInheritable Class DataAccess2
     Public Shared ReaderCacheThree As OleDbDataReader
     Public Shared ExtraConnectionString As String
     Public Shared ExtraValue As String
-    ' The name of the table the margin report fills. Its text is not in the source, so it holds its
-    ' own name.
-    Public Shared cnk As String = "cnk"
+    ' The name of the table the margin report fills. Its text is not in the source, so it holds the
+    ' placeholder "cnk".
+    Public Shared MarginTableName As String = "cnk"
 
     Public Shared Sub SetControlsEnabled(ByVal enabled As Boolean)
         Try

@@ -147,7 +147,7 @@ Public Class ReportFilterForm19
             ' 1 means a limit is expected, so 1 with an empty Tag stops the report.
             If SelectFilterButton.Tag.Length = 0 And SelectFilterButton.TabIndex = 1 Then XtraMessageBox.Show(TranslationModule.Translate("Non hai selezionato nessun margine!!!" & vbCrLf & "OPERAZIONE ANNULLATA"), TranslationModule.Translate("Attenzione!!"), MessageBoxButtons.OK, MessageBoxIcon.Warning) : Exit Sub
 
-            Dim dt As New DataTable : dt = DataAccess2.FillDataTable(stringa(), DataAccess2.cnk)
+            Dim dt As New DataTable : dt = DataAccess2.FillDataTable(stringa(), DataAccess2.MarginTableName)
             ' A DataTable can belong to only one DataSet, so a copy is added; the report binds to
             ' that copy by table name.
             Dim ds As New DataSet : ds.Tables.Add(dt.Copy)
