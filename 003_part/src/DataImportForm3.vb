@@ -94,7 +94,7 @@ Public NotInheritable Class DataImportForm3
     End Sub
 
 
-    Private Function cnnt() As Boolean
+    Private Function ValidateInput() As Boolean
         Try
             If GridHelper.ValidateSearchLookUpEdit(ItemLookup, String.Empty, False, False) = False Then
                 XtraMessageBox.Show(TranslationModule.Translate("632"), TranslationModule.Translate("601"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -554,7 +554,7 @@ Public NotInheritable Class DataImportForm3
                 Return
             End If
 
-            If cnnt() = False Then
+            If ValidateInput() = False Then
                 Return
             Else
                 Call aktar()
