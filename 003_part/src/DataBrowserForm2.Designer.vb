@@ -224,7 +224,7 @@ Partial Class DataBrowserForm2
         '
         Me.ShowFormItem.Caption = "Ανανέωση"
         Me.ShowFormItem.Id = 15
-        Me.ShowFormItem.ImageOptions.Image = ImageResources.aaxk()
+        Me.ShowFormItem.ImageOptions.Image = ImageResources.ShowFormImage()
         Me.ShowFormItem.Name = "ShowFormItem"
         Me.ShowFormItem.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
         '
@@ -403,7 +403,7 @@ Partial Class DataBrowserForm2
         '
         'ShowFormMenuItem
         '
-        Me.ShowFormMenuItem.Image = ImageResources.aaxk()
+        Me.ShowFormMenuItem.Image = ImageResources.ShowFormImage()
         Me.ShowFormMenuItem.Name = "ShowFormMenuItem"
         Me.ShowFormMenuItem.Size = New System.Drawing.Size(172, 22)
         Me.ShowFormMenuItem.Text = "Ανανέωση"

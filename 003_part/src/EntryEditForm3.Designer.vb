@@ -300,7 +300,7 @@ Partial Class EntryEditForm3
         '
         'FillDetailButton
         '
-        Me.FillDetailButton.ImageOptions.Image = ImageResources.aavo()
+        Me.FillDetailButton.ImageOptions.Image = ImageResources.FillDetailImage()
         Me.FillDetailButton.Location = New System.Drawing.Point(340, 45)
         Me.FillDetailButton.Name = "FillDetailButton"
         Me.FillDetailButton.Size = New System.Drawing.Size(24, 20)

@@ -1014,25 +1014,27 @@ Friend Module ImageResources
     End Function
     
 
-    ' The images the forms ask for under these names; each is looked up under its own name.
+    ' The images the forms ask for under these names; each is looked up under its own name, except
+    ' ToBillImage, FillDetailImage, TotalsImage and ShowFormImage, named for the item that shows
+    ' them and looked up under their resource names.
 
     Friend Function _120() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("_120", _resourceCulture), System.Drawing.Bitmap)
     End Function
 
-    Friend Function aave() As System.Drawing.Bitmap
+    Friend Function ToBillImage() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("aave", _resourceCulture), System.Drawing.Bitmap)
     End Function
 
-    Friend Function aavo() As System.Drawing.Bitmap
+    Friend Function FillDetailImage() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("aavo", _resourceCulture), System.Drawing.Bitmap)
     End Function
 
-    Friend Function aawg() As System.Drawing.Bitmap
+    Friend Function TotalsImage() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("aawg", _resourceCulture), System.Drawing.Bitmap)
     End Function
 
-    Friend Function aaxk() As System.Drawing.Bitmap
+    Friend Function ShowFormImage() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("aaxk", _resourceCulture), System.Drawing.Bitmap)
     End Function
 

@@ -405,7 +405,7 @@ Partial Class RecordEditForm8
         '
         'toBillToolStripMenuItem
         '
-        Me.toBillToolStripMenuItem.Image = ImageResources.aave()
+        Me.toBillToolStripMenuItem.Image = ImageResources.ToBillImage()
         Me.toBillToolStripMenuItem.Name = CallerVerifier.GetString2(-1144057474)
         Me.toBillToolStripMenuItem.Size = New System.Drawing.Size(281, 22)
         Me.toBillToolStripMenuItem.Text = CallerVerifier.GetString2(-1144672214)

@@ -339,7 +339,7 @@ Partial Class ReportForm2
         'TotalsTab
         '
         Me.TotalsTab.Controls.Add(Me.SummaryGrid)
-        Me.TotalsTab.Image = ImageResources.aawg()
+        Me.TotalsTab.Image = ImageResources.TotalsImage()
         Me.TotalsTab.Name = "TotalsTab"
         Me.TotalsTab.Size = New System.Drawing.Size(867, 536)
         Me.TotalsTab.Text = "Articolo"
