@@ -6,15 +6,15 @@ Friend Module Images
         Return New Bitmap(16, 16)
     End Function
 
-    Public Function ak() As Image
+    Public Function SkipWaitImage() As Image
         Return Blank()
     End Function
 
-    Public Function fi() As Image
+    Public Function ExitImage() As Image
         Return Blank()
     End Function
 
-    Public Function al() As Image
+    Public Function UpdateImage() As Image
         Return Blank()
     End Function
 End Module

@@ -168,7 +168,7 @@ Partial Class UpdaterForm
         '
         'SkipWaitButton
         '
-        Me.SkipWaitButton.Image = Images.ak()
+        Me.SkipWaitButton.Image = Images.SkipWaitImage()
         Me.SkipWaitButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.SkipWaitButton.Location = New System.Drawing.Point(510, 28)
         Me.SkipWaitButton.Name = StringLookup.cp(247147351)
@@ -179,7 +179,7 @@ Partial Class UpdaterForm
         '
         'ExitButton
         '
-        Me.ExitButton.Image = Images.fi()
+        Me.ExitButton.Image = Images.ExitImage()
         Me.ExitButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExitButton.Location = New System.Drawing.Point(12, 187)
         Me.ExitButton.Name = StringLookup.cp(247147334)
@@ -190,7 +190,7 @@ Partial Class UpdaterForm
         '
         'UpdateButton
         '
-        Me.UpdateButton.Image = Images.al()
+        Me.UpdateButton.Image = Images.UpdateImage()
         Me.UpdateButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.UpdateButton.Location = New System.Drawing.Point(450, 191)
         Me.UpdateButton.Name = StringLookup.cp(247147290)
