@@ -1,4 +1,4 @@
-' Jobs that the program's own missing parts (issue 9) complete: the scale model setting, the
+' Jobs that the program's own parts missing from the source complete: the scale model setting, the
 ' variance rows of ReportFilterForm11, a report built on its empty resource set, and the update
 ' choice that the data-file check opens (ModeChoiceForm's job, done by LaunchChooserForm).
 Public Class OwnPartsTests

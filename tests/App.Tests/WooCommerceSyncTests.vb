@@ -8,7 +8,7 @@ Imports WooCommerceNET.WooCommerce.v3
 ''' <summary>
 ''' The WooCommerce product sync's read of the shop, WooCommerceSync.GetProductsAsync as
 ''' ProductImportForm and ProductSyncForm run it, and the shop check the sync runs first
-''' (SetFlagAsync, joined by issue 9), and CustomerForm's read of the shop's customers, against a
+''' (SetFlagAsync), and CustomerForm's read of the shop's customers, against a
 ''' local listener that stands for the shop. The shop
 ''' URL and key pair are the program's registry settings (under the sync's names and the check's):
 ''' the test points them at the listener and puts the settings key back afterwards. Here, as on the program's window
