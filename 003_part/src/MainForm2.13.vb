@@ -10,7 +10,7 @@ Partial Public NotInheritable Class MainForm2
 
     Public askn, Bradezo As Boolean
     Private asko As Boolean
-    Private asky As Decimal
+    Private rowTaxRate As Decimal
     ''' <summary>
     ''' Solves the row backwards from the value in the -1144113078 column, undoing RecalculateRow's
     ''' steps in reverse order. Example: 94.40 at rate 18 gives 80, minus a zero product term stays
@@ -27,11 +27,11 @@ Partial Public NotInheritable Class MainForm2
 
             ' The rate is read at 8 digits in both directions; keep it equal to the one in
             ' RecalculateRow, or a round trip drifts.
-            asky = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
+            rowTaxRate = AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
 
             ' A rate of -100 divides by zero here, and a -1144123361 value of 100 does the same
             ' below. The empty Catch then leaves the row unchanged.
-            arabedel = (AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits) / (1D + (asky / 100)))
+            arabedel = (AppHelper.ParseRoundedDecimal(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144113078))), FormLauncher.RoundingDigits) / (1D + (rowTaxRate / 100)))
             ' RecalculateRow adds this product after the percentage reduction, so it must come off
             ' before dividing by (1 - pct / 100).
             arabedel = arabedel - AkikmaBirimFiyat
