@@ -16,7 +16,7 @@ Partial Public NotInheritable Class EntryEditForm7
     Private acox As Integer
     Private acoy As Byte
     Private acoz As String
-    Private acpa As String
+    Private _detailsQuery As String
 
     Private Function BuildInvoiceLine(lineNumber As Integer, row As Data.DataRow, description As String, note As String, Optional quantity As Decimal = 0, Optional grossPrice As Decimal = 0, Optional vatRate As Decimal = 0, Optional isFlagged As Boolean = False) As String
         Try
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class EntryEditForm7
                 If GridHelper.ValidateSearchLookUpEdit(lookUp, String.Empty, False, False) Then
                     ' acor is put into the query, so ResolvePrimaryLabel must have run first. If
                     ' acor is Nothing, Length throws and the timed alert is shown instead.
-                    acpa = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295986) &
+                    _detailsQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295986) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295984) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296059) &
                         IIf(acor.Length > 0, acor, CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296089) &
@@ -159,9 +159,9 @@ Partial Public NotInheritable Class EntryEditForm7
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295745) &
                         CallerVerifier.GetString2(-1144295808) & CInt(lookUp.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
                     ' DataAccess.IsDirty chooses between the SQL Server reader and the OleDb
-                    ' reader. Both branches run the same query text held in acpa.
+                    ' reader. Both branches run the same query text held in _detailsQuery.
                     If DataAccess.IsDirty Then
-                        Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, acpa, True)
+                        Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _detailsQuery, True)
                         ' When no row comes back, detailEdit keeps its previous text and tag.
                         If sqlReader.HasRows Then
                             sqlReader.Read()
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         End If
                         sqlReader.Close() : sqlReader = Nothing
                     Else
-                        Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, acpa, True)
+                        Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _detailsQuery, True)
                         If oleReader.HasRows Then
                             oleReader.Read()
                             detailEdit.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295887)))
@@ -268,14 +268,14 @@ Partial Public NotInheritable Class EntryEditForm7
     Private Sub LoadCustomerDetails(sender As Object, e As EventArgs)
         Try
             If GridHelper.ValidateLookUpEdit(LookUpEdit1, String.Empty, False, False) Then
-                acpa = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295550) &
+                _detailsQuery = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295550) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295559) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295662) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295220) &
                     DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295245) &
                     LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                 If DataAccess.IsDirty Then
-                    Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, acpa, True)
+                    Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _detailsQuery, True)
                     If sqlReader.HasRows Then
                         sqlReader.Read()
                         ' CByte throws on a null value or one above 255, and the catch below then
@@ -292,7 +292,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     End If
                     sqlReader.Close() : sqlReader = Nothing
                 Else
-                    Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, acpa, True)
+                    Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _detailsQuery, True)
                     If oleReader.HasRows Then
                         oleReader.Read()
                         acoq = CByte(oleReader(CallerVerifier.GetString2(-1144295311)))
