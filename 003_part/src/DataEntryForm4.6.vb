@@ -12,7 +12,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private bism As Integer
     Private bisn As Byte
     Private biso As String
-    Private bisw As String
+    Private detailsQuery As String
 #End Region
 
 #Region "Function"
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub LoadRecordDetails(ByVal sender As Object, ByVal e As EventArgs)
         Try
             If GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
-                bisw = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
+                detailsQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295984) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144296059) & IIf(bisf.Length > 0, bisf, CallerVerifier.GetString2(-1144099316)) &
@@ -281,7 +281,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' Both branches read only the first row. When no row comes back, the fields keep
                 ' whatever values they held before.
                 If DataAccess.IsLocalMode Then
-                    drSql = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, bisw, True)
+                    drSql = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, detailsQuery, True)
                     If drSql.HasRows Then
                         drSql.Read()
                         ' Text and Tag get the same value, so Tag keeps the loaded value even if
@@ -293,7 +293,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     drSql.Close()
                     drSql = Nothing
                 Else
-                    drOle = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, bisw, True)
+                    drOle = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, detailsQuery, True)
                     If drOle.HasRows Then
                         drOle.Read()
                         GroupText.Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub LoadSecondRecord(ByVal sender As Object, ByVal e As EventArgs)
         Try
             If GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
-                bisw = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
+                detailsQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295984) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144296059) & IIf(bisf.Length > 0, bisf, CallerVerifier.GetString2(-1144099316)) &
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class DataEntryForm4
                        CallerVerifier.GetString2(-1144295745) & CallerVerifier.GetString2(-1144295808) & CInt(LookUp48.EditValue).ToString() & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsLocalMode Then
-                    Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, bisw, True)
+                    Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, detailsQuery, True)
                     If drSql.HasRows Then
                         drSql.Read()
                         TextBox41.Text = drSql.Item(CallerVerifier.GetString2(-1144295887))
@@ -356,7 +356,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     drSql.Close()
                     drSql = Nothing
                 Else
-                    Dim drOle As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, bisw, True)
+                    Dim drOle As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, detailsQuery, True)
                     If drOle.HasRows Then
                         drOle.Read()
                         TextBox41.Text = drOle.Item(CallerVerifier.GetString2(-1144295887))
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class DataEntryForm4
             ' An invalid selection loads nothing, but Finally still recomputes bisf from the
             ' current bise.
             If GridHelper.ValidateLookUpEdit(Combo57, String.Empty, False, False) Then
-                bisw = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) &
+                detailsQuery = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295550) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295559) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295662) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) &
@@ -391,7 +391,7 @@ Partial Public NotInheritable Class DataEntryForm4
                        CallerVerifier.GetString2(-1144295245) & Combo57.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsLocalMode Then
-                    Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, bisw, True)
+                    Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, detailsQuery, True)
                     If drSql.HasRows Then
                         drSql.Read()
                         ' bise must be assigned before Finally calls UpdatePrimaryDirection, which
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     drSql.Close()
                     drSql = Nothing
                 Else
-                    Dim drOle As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, bisw, True)
+                    Dim drOle As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, detailsQuery, True)
                     If drOle.HasRows Then
                         drOle.Read()
                         bise = CByte(drOle.Item(CallerVerifier.GetString2(-1144295311)))
