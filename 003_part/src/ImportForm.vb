@@ -140,7 +140,7 @@ Public NotInheritable Class ImportForm
 
                         fararr = s4.Split(CChar(IIf(ModeLookUp.EditValue = 2, CallerVerifier.GetString2(-1144028248), IIf(ToggleCheckBox.Checked, ControlChars.Tab, CallerVerifier.GetString2(-1144028248)))))
 
-                        If Not TextUtil.bvee(fararr) Then
+                        If Not TextUtil.AreAllEmpty(fararr) Then
 
                             Dim dr As DataRow = dt.NewRow
 
@@ -734,25 +734,25 @@ Public NotInheritable Class ImportForm
                                         Exit For
                                     Else
 
-                                        ' Each detail line is written through FormLauncher.obi,
-                                        ' and then ReplaceAllocations runs for the same new
-                                        ' document.
+                                        ' Each detail line is written through
+                                        ' FormLauncher.SaveEntryLine, and then ReplaceAllocations
+                                        ' runs for the same new document.
                                         For Each drrp As DataRowView In dv
-                                            record.odx(drrp.Row)
-                                            record.odx(newId)
-                                            record.ody(CInt(drrp.Item(CallerVerifier.GetString2(-1144315611))))
-                                            record.odx(CDec(drrp.Item(CallerVerifier.GetString2(-1144126548))))
-                                            record.ody(CDec(drrp.Item(CallerVerifier.GetString2(-1144113078))))
-                                            record.ody(True)
-                                            record.odz(CDec(drrp.Item(CallerVerifier.GetString2(-1144125052))))
-                                            record.oee(CInt(drrp.Item(CallerVerifier.GetString2(-1144127086))))
-                                            record.oea(String.Empty)
+                                            record.SetPriceListRow(drrp.Row)
+                                            record.SetEntryNumber(newId)
+                                            record.SetCategoryId(CInt(drrp.Item(CallerVerifier.GetString2(-1144315611))))
+                                            record.SetQuantity(CDec(drrp.Item(CallerVerifier.GetString2(-1144126548))))
+                                            record.SetVatRateOverride(CDec(drrp.Item(CallerVerifier.GetString2(-1144113078))))
+                                            record.SetPriceIncludesVat(True)
+                                            record.SetAmount(CDec(drrp.Item(CallerVerifier.GetString2(-1144125052))))
+                                            record.SetCustomerId(CInt(drrp.Item(CallerVerifier.GetString2(-1144127086))))
+                                            record.SetDescriptionSuffix(String.Empty)
 
-                                            Dim result As FormLauncher.FlagHolder = FormLauncher.obi(updateCmd, readCmd, record)
+                                            Dim result As FormLauncher.FlagHolder = FormLauncher.SaveEntryLine(updateCmd, readCmd, record)
 
-                                            If Not result.odb() Then
-                                                Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.cnmf(), code), ErrorView, Nothing, String.Empty, False)
-                                                MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.cnmf(), code))
+                                            If Not result.Succeeded Then
+                                                Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.ErrorMessage, code), ErrorView, Nothing, String.Empty, False)
+                                                MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280852), drrp.Item(CallerVerifier.GetString2(-1144123753)), result.ErrorMessage, code))
                                                 Call transaction.Rollback()
                                                 res = False
                                                 ' Exit For leaves only this inner loop. The check
@@ -761,7 +761,7 @@ Public NotInheritable Class ImportForm
                                             End If
                                             result = FormLauncher.ReplaceAllocations(newId, readCmd, docType, nextNumber, False)
 
-                                            If Not result.odb() Then
+                                            If Not result.Succeeded Then
                                                 Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280529), code), ErrorView, Nothing, String.Empty, False)
                                                 MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280529), code))
                                                 Call transaction.Rollback()

@@ -421,7 +421,7 @@ Partial Public NotInheritable Class MainForm2
     Public txtRabota As New DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
-    ''' The names other code gives this form's grid view, lookup tables and approval switch.
+    ''' The names other code gives this form's grid view and its first lookup table.
     ''' </summary>
     Friend ReadOnly Property MainView As DevExpress.XtraGrid.Views.Grid.GridView
         Get
@@ -431,36 +431,6 @@ Partial Public NotInheritable Class MainForm2
     Friend ReadOnly Property asnk As DataTable
         Get
             Return CategoriesTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnm As DataTable
-        Get
-            Return UnitsTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnn As DataTable
-        Get
-            Return TaxesTable
-        End Get
-    End Property
-    Friend ReadOnly Property asno As DataTable
-        Get
-            Return CurrenciesTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnp As DataTable
-        Get
-            Return SuppliersTable
-        End Get
-    End Property
-    Friend ReadOnly Property asnq As DataTable
-        Get
-            Return PaymentsTable
-        End Get
-    End Property
-    Friend ReadOnly Property arzy As Boolean
-        Get
-            Return RequireApproval
         End Get
     End Property
 

@@ -78,7 +78,7 @@ Public NotInheritable Class PageSelectorForm
         FormLauncher.SaveFormBounds(Me)
     End Sub
 
-    Private Sub relo()
+    Private Sub LoadData()
         ' Adds the tick column to the loaded table. With AllowDBNull False and DefaultValue False,
         ' every row starts unticked and never holds DBNull, so the "= True" tests elsewhere always
         ' get a value to compare.
@@ -92,7 +92,7 @@ Public NotInheritable Class PageSelectorForm
         GridControl.DataSource = dt.DefaultView
     End Sub
 
-    Private Sub caz()
+    Private Sub LockColumns()
         ' Makes every column read-only. Load must call this before it re-enables editing on the
         ' tick column, or that column is locked as well.
         For i = 0 To GridView.Columns.Count - 1
@@ -104,7 +104,7 @@ Public NotInheritable Class PageSelectorForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 950, 750)
-            relo()
+            LoadData()
             ' Row count captured right after loading. Apply compares it with the count shown in
             ' RowCountItem to decide btn.TabIndex.
             NrTotalFiltrRand = GridView.DataRowCount
@@ -119,7 +119,7 @@ Public NotInheritable Class PageSelectorForm
             AutoFilterItem_CheckedChanged(Nothing, Nothing)
             SelectMultipleItem_CheckedChanged(Nothing, Nothing)
             MultiSelectCheckItem_CheckedChanged(Nothing, Nothing)
-            caz()
+            LockColumns()
             GridView.Columns(CallerVerifier.GetString2(-1144258481)).OptionsColumn.AllowEdit = True
             GridView.Columns(CallerVerifier.GetString2(-1144258481)).Fixed = FixedStyle.Left
             GridView.Columns(CallerVerifier.GetString2(-1144258481)).AppearanceCell.BackColor = Color.LightPink

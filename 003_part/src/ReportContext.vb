@@ -710,10 +710,6 @@ Partial Public NotInheritable Class ReportContext
             RunPrintJobOperation(form, documentId, saveXml, isReprint, showMessages, firstAmount, secondAmount, sendToPrinter, saveToFile, notify, exportOption, printerName, exportFolder, copies, logView)
         End Sub
 
-        Public Shared Sub ylx(form As XtraForm, documentId As Integer, saveXml As Boolean, isReprint As Boolean, showMessages As Boolean, firstAmount As Decimal, secondAmount As Decimal, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean, exportOption As Boolean, printerName As String, exportFolder As String, copies As Byte, logView As GridView)
-            RunPrintJobOperation(form, documentId, saveXml, isReprint, showMessages, firstAmount, secondAmount, sendToPrinter, saveToFile, notify, exportOption, printerName, exportFolder, copies, logView)
-        End Sub
-
         ''' <summary>
         ''' This is an Async Sub, so callers cannot await it or see its result. The visible signals
         ''' are the alerts and the button being re-enabled in Finally. All exceptions are caught
@@ -1178,10 +1174,10 @@ Partial Public NotInheritable Class ReportContext
         ' suffixes of the four amount slots, and the selected code. The code that loads them is not in
         ' the source, so they keep their defaults.
         Public Shared ccal As Integer
-        Public Shared ccax As String = String.Empty
-        Public Shared cda As String = String.Empty
-        Public Shared ccs As String = String.Empty
-        Public Shared cdh As String = String.Empty
+        Public Shared SlotSuffix1 As String = String.Empty
+        Public Shared SlotSuffix2 As String = String.Empty
+        Public Shared SlotSuffix3 As String = String.Empty
+        Public Shared SlotSuffix4 As String = String.Empty
         Public Shared SelectedCount As Integer
 
         ''' <summary>
@@ -1289,10 +1285,6 @@ Partial Public NotInheritable Class ReportContext
         End Sub
 
         Public Shared Sub ParLoadFunction(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
-            Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
-        End Sub
-
-        Public Shared Sub yqt(form As XtraForm, documentId As Integer, saveXml As Boolean, showMessages As Boolean, sendToPrinter As Boolean, saveToFile As Boolean, notify As Boolean)
             Print(form, documentId, saveXml, showMessages, sendToPrinter, saveToFile, notify)
         End Sub
 
