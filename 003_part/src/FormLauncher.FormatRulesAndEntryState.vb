@@ -286,7 +286,7 @@ Partial Module FormLauncher
     End Sub
 
     ' The filter and caption are taken as Object so that a call with Nothing for both, OpenGridForm(form,
-    ' Nothing, Nothing, text), binds to the grid overload (FormLauncher.7) it means.
+    ' Nothing, Nothing, text), binds to the grid overload (FormLauncher.EntityAndDashboardForms.vb) it means.
     Public Sub OpenGridForm(owner As DevExpress.XtraEditors.XtraForm, firstFilter As Object, caption As Object, secondFilter As String)
         Try
             Dim nosf = String.Empty
