@@ -1,6 +1,6 @@
 ''' <summary>
-''' The paths of the accounting service's API calls (PaymentGateway2.9.vb). Their text is not in the
-''' source, so each holds its own name.
+''' The paths of the accounting service's API calls (PaymentGateway2.ExternalApiCall.vb). Their text
+''' is not in the source, so each holds its own name.
 ''' </summary>
 Public NotInheritable Class Apis
     Public NotInheritable Class ApiEnpoints
