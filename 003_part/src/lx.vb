@@ -1,5 +1,5 @@
 ''' <summary>
-''' The shop address of the order updates (WooCommerceSync.5.vb), kept with their key and secret
+''' The shop address of the order updates (WooCommerceSync.OrdersAndCustomers.vb), kept with their key and secret
 ''' under the program's "KM-e", "WC" settings.
 ''' </summary>
 Public Module lx

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The WooCommerce category sync's texts, column and setting names (WooCommerceSync.2.vb). Their
+''' The WooCommerce category sync's texts, column and setting names (WooCommerceSync.CategoryTables.vb). Their
 ''' text is not in the source, so each holds its own name.
 ''' </summary>
 Public NotInheritable Class rs
