@@ -1,4 +1,0 @@
-Partial Public NotInheritable Class BandedReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public NotInheritable Class BatchFilterForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public NotInheritable Class GroupFooterReport
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public NotInheritable Class GroupedReport2
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

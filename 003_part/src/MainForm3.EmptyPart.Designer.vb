@@ -1,4 +1,0 @@
-Partial Class MainForm3
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

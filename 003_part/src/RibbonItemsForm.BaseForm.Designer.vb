@@ -1,4 +1,0 @@
-Partial Class RibbonItemsForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public NotInheritable Class RibbonItemsForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public NotInheritable Class SpreadsheetRibbonForm
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
