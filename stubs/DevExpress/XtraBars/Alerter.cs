@@ -1,5 +1,5 @@
 // Stand-in for DevExpress (not served here): the alert window, a small borderless form shown in a
-// corner of the screen for a while. Written from the callers in 003.
+// corner of the screen for a while. Written from the callers in App.
 using System;
 using System.ComponentModel;
 using System.Drawing;

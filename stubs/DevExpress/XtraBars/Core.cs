@@ -1,5 +1,5 @@
 // Stand-in for DevExpress (not served here): bar manager, bars and bar items, shown on WinForms
-// MenuStrip/ToolStrip/StatusStrip. Written from the callers in 003; the report, spreadsheet and
+// MenuStrip/ToolStrip/StatusStrip. Written from the callers in App; the report, spreadsheet and
 // rich-text command items of other families derive from these names.
 using System;
 using System.Collections;

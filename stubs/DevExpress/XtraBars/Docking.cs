@@ -1,5 +1,5 @@
 // Stand-in for DevExpress (not served here): dock panels docked at the form's edges; a tabbed
-// panel shows its child panels as tabs. Written from the callers in 003.
+// panel shows its child panels as tabs. Written from the callers in App.
 using System;
 using System.Collections;
 using System.Collections.Generic;

@@ -1,6 +1,6 @@
 // Stand-in for DevExpress (not served here): the accordion menu (elements stacked top-down, groups
 // open and close, an item may show a content panel below it) and the navigation pane (a page chosen
-// from a strip of page buttons). Written from the callers in 003.
+// from a strip of page buttons). Written from the callers in App.
 using System;
 using System.Collections;
 using System.Collections.Generic;
