@@ -1,4 +1,6 @@
 using System;
+using System.Globalization;
+using System.Threading;
 using AlnoLin.Data;
 using Xunit;
 
@@ -49,8 +51,8 @@ namespace AlnoLin.Tests
         [Fact]
         public void ADateFilterKeepsTheGregorianYearUnderAnotherCalendar()
         {
-            var saved = System.Threading.Thread.CurrentThread.CurrentCulture;
-            System.Threading.Thread.CurrentThread.CurrentCulture = new System.Globalization.CultureInfo("th-TH");
+            CultureInfo saved = Thread.CurrentThread.CurrentCulture;
+            Thread.CurrentThread.CurrentCulture = new CultureInfo("th-TH");
             try
             {
                 var invoices = new BindTable("Invoices", "SELECT * FROM Invoices");
@@ -61,7 +63,7 @@ namespace AlnoLin.Tests
             }
             finally
             {
-                System.Threading.Thread.CurrentThread.CurrentCulture = saved;
+                Thread.CurrentThread.CurrentCulture = saved;
             }
         }
     }
