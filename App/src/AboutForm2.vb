@@ -114,10 +114,11 @@ Public NotInheritable Class AboutForm2
                     ' inner Try, so it reaches the outer message box.
                     parameter.Value = Convert.ToInt16(MainMenuHelper.DefaultTitle)
                     parameters.Add(parameter)
+                    Dim dt_as As SqlDataReader = Nothing
                     Try
                         ' Only the first row is read. If the call fails or returns no rows,
                         ' AccountKeyLabel keeps its designer text.
-                        Dim dt_as As SqlDataReader = DataAccess.ExecuteStoredProcedure(DataAccess.BuildConnectionString(12), "Sm_Acc_AddlSoftware", parameters)
+                        dt_as = DataAccess.ExecuteStoredProcedure(DataAccess.BuildConnectionString(12), "Sm_Acc_AddlSoftware", parameters)
                         If dt_as.HasRows Then
                             dt_as.Read()
                             AccountKeyLabel.Text = dt_as("Sm_Acc_Acc_Key")
@@ -125,6 +126,11 @@ Public NotInheritable Class AboutForm2
                             dt_as = Nothing
                         End If
                     Catch
+                    Finally
+                        If dt_as IsNot Nothing Then
+                            dt_as.Close()
+                            dt_as = Nothing
+                        End If
                     End Try
                     Dim parameters5 As New List(Of SqlParameter)
                     Dim parameter5 As New SqlParameter
@@ -141,6 +147,11 @@ Public NotInheritable Class AboutForm2
                             DataAccess.CurrentReader = Nothing
                         End If
                     Catch
+                    Finally
+                        If DataAccess.CurrentReader IsNot Nothing Then
+                            DataAccess.CurrentReader.Close()
+                            DataAccess.CurrentReader = Nothing
+                        End If
                     End Try
                     Try
                         Dim params As New List(Of SqlParameter)
