@@ -56,6 +56,7 @@ Partial Public NotInheritable Class AccountForm
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142856981)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     AppHost.AppHost.GetConnectionForm().Show(Me)
                     Me.Close()
+                    Exit Sub
                 Else
                     ' Integer.Parse throws if the stored value is not a whole number. The Catch
                     ' below then shows the message, and the saved name and the poll timer are
