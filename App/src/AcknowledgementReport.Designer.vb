@@ -124,7 +124,7 @@ Partial Class AcknowledgementReport
         Me.DetailCountCell.Dpi = 254.0!
         Me.DetailCountCell.Name = "XrTableCell1"
         Me.DetailCountCell.StylePriority.UseTextAlignment = False
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.DetailCountCell.Summary = XrSummary1
         Me.DetailCountCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -285,7 +285,8 @@ Partial Class AcknowledgementReport
         Me.AmountLabel.StylePriority.UseBorders = False
         Me.AmountLabel.StylePriority.UseFont = False
         Me.AmountLabel.StylePriority.UseTextAlignment = False
-        XrSummary3.FormatString = "{0:dd-MMM-yyyy hh:mm:ss tt}"
+        XrSummary3.FormatString = "{0}"
+        XrSummary3.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary3.IgnoreNullValues = True
         XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.AmountLabel.Summary = XrSummary3
@@ -317,7 +318,8 @@ Partial Class AcknowledgementReport
         Me.TotalLabel.StylePriority.UseBorders = False
         Me.TotalLabel.StylePriority.UseFont = False
         Me.TotalLabel.StylePriority.UseTextAlignment = False
-        XrSummary4.FormatString = "{0:dd-MMM-yyyy hh:mm:ss tt}"
+        XrSummary4.FormatString = "{0}"
+        XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary4.IgnoreNullValues = True
         XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.TotalLabel.Summary = XrSummary4
@@ -341,7 +343,8 @@ Partial Class AcknowledgementReport
         Me.ItemCountLabel.StylePriority.UseBorders = False
         Me.ItemCountLabel.StylePriority.UseFont = False
         Me.ItemCountLabel.StylePriority.UseTextAlignment = False
-        XrSummary5.FormatString = "{0:dd-MMM-yyyy hh:mm:ss tt}"
+        XrSummary5.FormatString = "{0}"
+        XrSummary5.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary5.IgnoreNullValues = True
         XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.ItemCountLabel.Summary = XrSummary5
@@ -717,7 +720,8 @@ Partial Class AcknowledgementReport
         Me.CodeLabel.StylePriority.UseBorders = False
         Me.CodeLabel.StylePriority.UseFont = False
         Me.CodeLabel.StylePriority.UseTextAlignment = False
-        XrSummary8.FormatString = "{0:dd-MMM-yyyy hh:mm:ss tt}"
+        XrSummary8.FormatString = "{0}"
+        XrSummary8.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary8.IgnoreNullValues = True
         XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.CodeLabel.Summary = XrSummary8
