@@ -198,7 +198,7 @@ Public NotInheritable Class ActivationForm2
                         ' Parameter values persist between iterations, so status changes only for
                         ' rows with pr = 1.
                         If row("pr") = 1 Then command.Parameters("status").Value = row("zametki")
-                        result = CInt(command.ExecuteScalar())
+                        result = command.ExecuteNonQuery()
                         ' A result of zero or below rolls back everything saved so far.
                         If result > 0 Then
                             savedCount += 1
@@ -215,7 +215,7 @@ Public NotInheritable Class ActivationForm2
                         ' non-null prim.
                         command.Parameters("status").Value = 0
                         command.Parameters("prim").Value = NotesMemo.Text
-                        result = CInt(command.ExecuteScalar())
+                        result = command.ExecuteNonQuery()
                         If result > 0 Then
                             savedCount += 1
                         Else
@@ -248,6 +248,8 @@ Public NotInheritable Class ActivationForm2
                     If transaction IsNot Nothing Then transaction.Rollback()
                     XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Сообщение"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
+                    If command IsNot Nothing Then command.Dispose()
+                    connection.Dispose()
                     If saved = False Then
                         SaveButton.Enabled = True
                     End If
