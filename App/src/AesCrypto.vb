@@ -86,10 +86,18 @@ Public NotInheritable Class AesCrypto
             Dim plainTextBytes As Byte()
             ReDim plainTextBytes(cipherTextBytes.Length)
             Dim decryptedByteCount As Integer
-            decryptedByteCount = cryptoStream.Read(plainTextBytes, 0, plainTextBytes.Length)
-
-            memoryStream.Close()
-            cryptoStream.Close()
+            Try
+                Dim readCount As Integer
+                Do
+                    readCount = cryptoStream.Read(plainTextBytes, decryptedByteCount, plainTextBytes.Length - decryptedByteCount)
+                    decryptedByteCount += readCount
+                Loop While readCount > 0 AndAlso decryptedByteCount < plainTextBytes.Length
+            Finally
+                memoryStream.Close()
+                cryptoStream.Close()
+                decryptor.Dispose()
+                symmetricKey.Clear()
+            End Try
 
             Dim PLAINTEXT As String
             PLAINTEXT = Encoding.UTF8.GetString(plainTextBytes, 0, decryptedByteCount)
