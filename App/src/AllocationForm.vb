@@ -163,7 +163,7 @@ Public Class AllocationForm
                                            itemId.ToString + ") ")
             Else
 
-                Return DataAccess2.ExecuteScalarDecimal("Select dbo.FU_HPPBarang(" + branchCode + ", " +
+                Return DataAccess2.ExecuteScalarDecimal("Select dbo.FU_HPPBarang('" + branchCode + "', " +
                                            itemId.ToString + ") ")
 
             End If
@@ -285,9 +285,10 @@ Public Class AllocationForm
                         'Get CustomerID By PartnerID
                         sqlText = "Select CustomerID from Customer where PartnerID_of_Customer=@CustomerID "
                         sqlCommand.CommandText = sqlText
-                        ' The @CustomerID parameter from the query above is still attached,
-                        ' because Parameters.Clear only runs after this call. The lookup value
-                        ' therefore also serves as the PartnerID_of_Customer filter here.
+                        ' The partnerId found above serves as the PartnerID_of_Customer filter
+                        ' here.
+                        sqlCommand.Parameters.Clear()
+                        sqlCommand.Parameters.AddWithValue("@CustomerID", partnerId)
                         customerCode = CStr(sqlCommand.ExecuteScalar)
                         sqlCommand.Parameters.Clear()
 
@@ -473,7 +474,7 @@ Public Class AllocationForm
                                 sqlText = "Update Partner Set NumberInvoice = " + runningNumber.ToString + " where PartnerID = @PartnerID "
                                 sqlCommand.CommandText = sqlText
                                 sqlCommand.Parameters.Clear()
-                                sqlCommand.Parameters.AddWithValue("@PartnerID", CodeLookUp.EditValue)
+                                sqlCommand.Parameters.AddWithValue("@PartnerID", partnerId)
                                 sqlCommand.ExecuteNonQuery()
                                 sqlCommand.Parameters.Clear()
 
@@ -589,8 +590,10 @@ Public Class AllocationForm
                         'Get CustomerID By PartnerID
                         sqlText = "Select CustomerID from Customer where PartnerID_of_Customer=? "
                         oleCommand.CommandText = sqlText
-                        ' As in the SqlClient branch, the parameter added above is still bound to
-                        ' the ? marker here, so the lookup value is the filter.
+                        ' As in the SqlClient branch, the partnerId found above is bound to the ?
+                        ' marker here, so it is the filter.
+                        oleCommand.Parameters.Clear()
+                        oleCommand.Parameters.AddWithValue("@CustomerID", partnerId)
                         customerCode = CStr(oleCommand.ExecuteScalar)
                         oleCommand.Parameters.Clear()
 
@@ -733,7 +736,7 @@ Public Class AllocationForm
                                 sqlText = "Update Partner Set NumberInvoice = " + runningNumber.ToString + " where PartnerID = ? "
                                 oleCommand.CommandText = sqlText
                                 oleCommand.Parameters.Clear()
-                                oleCommand.Parameters.AddWithValue("@PartnerID", CodeLookUp.EditValue)
+                                oleCommand.Parameters.AddWithValue("@PartnerID", partnerId)
                                 oleCommand.ExecuteNonQuery()
                                 oleCommand.Parameters.Clear()
 
@@ -766,7 +769,7 @@ Public Class AllocationForm
                         oleCommand.ExecuteNonQuery()
                         ' Items not yet in Summary get a row first. The update below then adds
                         ' this invoice's quantity per ItemID to every matching Summary row.
-                        sqlText = "Insert Summary (ItemID, Value1_pembelian) Select idet.ItemID, idet.Qty From InvoiceDetail as idet Where idet.ItemID Not In (Select ItemID From Summary) and idet.InvoiceID = " + invoiceId.ToString + " "
+                        sqlText = "Insert Summary (ItemID, Value1_pembelian) Select Distinct idet.ItemID, 0 From InvoiceDetail as idet Where idet.ItemID Not In (Select ItemID From Summary) and idet.InvoiceID = " + invoiceId.ToString + " "
                         oleCommand.CommandText = sqlText
                         oleCommand.ExecuteNonQuery()
                         sqlText = "Update Summary Set Value1_pembelian = ISNULL(Summary.Value1_pembelian, 0) + t.item From (Select ItemID, Sum(Qty) as item From InvoiceDetail Where InvoiceID = " + invoiceId.ToString + " Group By ItemID) as t Where Summary.ItemID = t.ItemID"
