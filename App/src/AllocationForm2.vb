@@ -152,9 +152,9 @@ Public NotInheritable Class AllocationForm2
     End Sub
     Private Sub CargarListaDeConceptos()
 
+        Dim orders As SqlClient.SqlDataReader = Nothing
+        Dim uorders As OleDb.OleDbDataReader = Nothing
         Try
-            Dim orders As SqlClient.SqlDataReader
-            Dim uorders As OleDb.OleDbDataReader
             Dim preciof As Decimal
 
             ' Both branches build the same buttons. Only the provider differs: SqlClient when
@@ -187,6 +187,8 @@ Public NotInheritable Class AllocationForm2
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If orders IsNot Nothing Then orders.Close()
+            If uorders IsNot Nothing Then uorders.Close()
         End Try
     End Sub
     Public Function FormatLine(ByVal textoConcepto As String, ByVal porcPrecioNotaEnDinero As Integer, ByVal getprec As Decimal, ByVal stock As Decimal) As String
@@ -202,8 +204,8 @@ Public NotInheritable Class AllocationForm2
     Private Function enPor(ByVal texto As String, ByVal cant As Integer) As String
         Try
             ' This tests the field, not cant. Both are equal here because FormatLine passes the
-            ' field. If texto is shorter than cant, Substring throws and the name becomes empty.
-            If porcPrecioNotaEnDinero = 0 Then Return texto
+            ' field. If texto is not longer than cant, the whole name is returned.
+            If porcPrecioNotaEnDinero = 0 OrElse texto.Length <= cant Then Return texto
             Return texto.Substring(0, cant)
         Catch ex As Exception
             Return String.Empty
@@ -212,6 +214,7 @@ Public NotInheritable Class AllocationForm2
     Dim idsesion As Integer
     Dim porcCom As Decimal = 0
     Dim consult As Byte
+    Dim sinConcepto As Boolean
     Private Sub ClickPorcPrecio(sender As Object, e As EventArgs)
         Try
             Dim btnPres As DevExpress.XtraEditors.CheckButton = CType(sender, DevExpress.XtraEditors.CheckButton)
@@ -232,7 +235,8 @@ Public NotInheritable Class AllocationForm2
                 ObtenerTotalProductoConceptos()
             End If
         Catch ex As Exception
-
+            If TypeOf sender Is DevExpress.XtraEditors.CheckButton Then CType(sender, DevExpress.XtraEditors.CheckButton).Checked = False
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub ObtenerTotalProductoConceptos()
@@ -260,6 +264,7 @@ Public NotInheritable Class AllocationForm2
 
             If consultas = 0 Then
                 GridHelper.ShowTimedAlert("Debe seleccionar un concepto", 10000)
+                sinConcepto = True
                 Exit Sub
             Else
                 ' A value of 1 goes through GetSlot33 and any other value through GetSlot08.
@@ -305,6 +310,7 @@ Public NotInheritable Class AllocationForm2
     Private Sub BtnCancel_Click(sender As Object, e As EventArgs) Handles BtnCancel.Click
         Try
             Me.Cursor = Cursors.WaitCursor
+            sinConcepto = False
             Select Case cronvinculociones
                 Case 1
                     Call AddsesionProducto()
@@ -313,10 +319,10 @@ Public NotInheritable Class AllocationForm2
             End Select
         Catch ex As Exception
         Finally
-            ' The form closes even when the save failed or no concept was chosen. The row keeps
-            ' whatever was written before the failure.
+            ' The form closes even when the save failed, but stays open when no concept was
+            ' chosen. The row keeps whatever was written before the failure.
             Me.Cursor = Cursors.Arrow
-            Me.Close()
+            If Not sinConcepto Then Me.Close()
         End Try
     End Sub
 End Class
