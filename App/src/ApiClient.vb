@@ -194,7 +194,7 @@ Public NotInheritable Class ApiClient
                                             item.SetComment(fields(13))
                                             item.SetMemo(fields(14))
                                             item.SetRemark(fields(15))
-                                            If Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
+                                            If fieldCount > 16 AndAlso Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
                                             items.Add(item)
                                         End If
                                     End If
@@ -211,8 +211,8 @@ Public NotInheritable Class ApiClient
                     ' by the code's description even on success. Any code other than RET_OK,
                     ' including unknown ones with an empty description, sets hasError.
                     If jobType = "JobPayFAK" Then
-                        message = GetResultDescription(parts(2))
-                        If parts(2) <> "RET_OK" Then
+                        If partCount > 2 Then message = GetResultDescription(parts(2))
+                        If partCount < 3 OrElse parts(2) <> "RET_OK" Then
                             hasError = True
                         End If
                     End If
@@ -220,7 +220,7 @@ Public NotInheritable Class ApiClient
                     ' JobPayPOK returns a single item in part 1 and no document id or number.
                     If jobType = "JobPayPOK" Then
                         If parts(0) = "!1POK" Then
-                            itemsText = parts(1)
+                            itemsText = If(partCount > 1, parts(1), String.Empty)
                             If itemsText <> String.Empty Then
 
 
@@ -244,7 +244,7 @@ Public NotInheritable Class ApiClient
                                     item.SetComment(fields(13))
                                     item.SetMemo(fields(14))
                                     item.SetRemark(fields(15))
-                                    If Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
+                                    If fieldCount > 16 AndAlso Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
                                     items.Add(item)
                                 End If
                             End If
@@ -280,7 +280,7 @@ Public NotInheritable Class ApiClient
                                             item.SetComment(fields(13))
                                             item.SetMemo(fields(14))
                                             item.SetRemark(fields(15))
-                                            If Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
+                                            If fieldCount > 16 AndAlso Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
                                             items.Add(item)
                                         End If
                                     End If
@@ -321,7 +321,7 @@ Public NotInheritable Class ApiClient
                                             item.SetComment(fields(13))
                                             item.SetMemo(fields(14))
                                             item.SetRemark(fields(15))
-                                            If Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
+                                            If fieldCount > 16 AndAlso Decimal.TryParse(fields(16).Replace("."c, ","c), total) Then item.SetTotal(total)
                                             items.Add(item)
                                         End If
                                     End If
