@@ -200,9 +200,9 @@ Public NotInheritable Class AppHelper
     End Sub
 
     Public Shared Function ToZeroIfEmpty(value As Object)
-        If value = String.Empty Then
+        If IsDBNull(value) Then
             Return 0
-        ElseIf IsDBNull(value) Then
+        ElseIf value = String.Empty Then
             Return 0
         Else
             Return value
@@ -659,11 +659,14 @@ Public NotInheritable Class AppHelper
             Dim ByteArray(CInt(fs.Length)) As Byte
 
             fs.Read(ByteArray, 0, CInt(fs.Length))
+            fs.Close()
 
             Dim memstrm As New MemoryStream(ByteArray)
             Dim tmpimg As Image = Image.FromStream(memstrm)
 
-            tmpimg.GetThumbnailImage(150, 110, Nothing, IntPtr.Zero)
+            tmpimg.GetThumbnailImage(150, 110, Nothing, IntPtr.Zero).Dispose()
+            tmpimg.Dispose()
+            memstrm.Dispose()
         End If
     End Sub
 
@@ -755,7 +758,7 @@ Public NotInheritable Class AppHelper
     Public Shared Function FormatSecondsAsDuration(seconds As Long) As String
         Dim span As TimeSpan = New TimeSpan(0, 0, seconds)
 
-        Return span.Hours.ToString() & CallerVerifier.GetString2(-1144069676) &
+        Return (span.Days * 24 + span.Hours).ToString() & CallerVerifier.GetString2(-1144069676) &
                span.Minutes.ToString() & CallerVerifier.GetString2(-1144069676) &
                span.Seconds.ToString()
 
@@ -768,7 +771,7 @@ Public NotInheritable Class AppHelper
     End Function
 
     Public Shared Function NormalizeDirectoryKey(text As String) As String
-        text.Replace(Chr(32), Chr(95))
+        text = text.Replace(Chr(32), Chr(95))
         Return Regex.Replace(text, CallerVerifier.GetString2(-1144130945), String.Empty).ToLower()
 
     End Function
@@ -777,7 +780,7 @@ Public NotInheritable Class AppHelper
         Try
             Dim _proc_info As New ProcessStartInfo(CallerVerifier.GetString2(-1144130993))
 
-            _proc_info.UseShellExecute = False
+            _proc_info.UseShellExecute = True
             _proc_info.CreateNoWindow = True
             _proc_info.Verb = CallerVerifier.GetString2(-1144130978)
             _proc_info.Arguments = CallerVerifier.GetString2(-1144131030) & arguments & CallerVerifier.GetString2(-1144101247)
@@ -1749,7 +1752,7 @@ Public NotInheritable Class AppHelper
             Dim _destination_folder As String = String.Empty
 
             open_file_dialog.Title = TranslationModule.Translate(CallerVerifier.GetString2(-1144129627))
-            open_file_dialog.InitialDirectory = MainMenuHelper.UserName
+            open_file_dialog.InitialDirectory = initialFolder
             open_file_dialog.ValidateNames = False
             open_file_dialog.CheckFileExists = False
             open_file_dialog.CheckPathExists = True
@@ -1758,6 +1761,10 @@ Public NotInheritable Class AppHelper
             Do
                 If open_file_dialog.ShowDialog() = DialogResult.OK Then
                     _destination_folder = Path.GetDirectoryName(open_file_dialog.FileName.Replace(CallerVerifier.GetString2(-1144129684), String.Empty))
+                Else
+                    _destination_folder = String.Empty
+
+                    Exit Do
                 End If
 
             Loop Until _destination_folder.Length > 0 And Directory.Exists(_destination_folder)
@@ -2046,7 +2053,7 @@ Public NotInheritable Class AppHelper
     Public Shared Sub WriteTextFile(fileName As String, content As String)
         Try
             Dim sStreamWriter As StreamWriter = File.CreateText(fileName)
-            sStreamWriter.WriteLine(content, System.Text.Encoding.GetEncoding(CallerVerifier.GetString2(-1144129441)))
+            sStreamWriter.Write(content)
             sStreamWriter.Flush()
             sStreamWriter.Close()
 
@@ -2125,7 +2132,7 @@ Public NotInheritable Class AppHelper
         Try
 
             Dim _encoding As System.Text.Encoding = System.Text.Encoding.GetEncoding(encodingName)
-            Dim _FileStream As New FileStream(fileName, FileMode.Create)
+            Using _FileStream As New FileStream(fileName, FileMode.Create)
             Dim _StreamWriter As New StreamWriter(_FileStream, _encoding)
 
             For _i = 0 To sourceFiles.Count - 1
@@ -2144,6 +2151,7 @@ Public NotInheritable Class AppHelper
             _StreamWriter.Flush()
             _FileStream.Flush()
             _FileStream.Close()
+            End Using
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144129492) & ex.Message.ToString(), 10000)
@@ -2303,6 +2311,7 @@ Public NotInheritable Class AppHelper
                         _StreamReader.ReadLine()
                         _count += 1
                     Else
+                        _StreamReader.Close()
                         Return String.Empty
                     End If
 
@@ -2563,7 +2572,7 @@ Public NotInheritable Class AppHelper
         Dim tmp As String = String.Empty
 
         For y = 0 To length - 1
-            tmp += valid_chars(rnd.Next(valid_chars.Length - 1))
+            tmp += valid_chars(rnd.Next(valid_chars.Length))
         Next
 
         Return IIf(upperCase, tmp.ToUpper(), tmp)
@@ -3167,7 +3176,7 @@ Public NotInheritable Class AppHelper
                 Next
 
                 For Each _folder As String In Directory.GetDirectories(folder)
-                    DeleteDirectoryContents(_folder, False)
+                    DeleteDirectoryContents(_folder, deleteRoot)
                 Next
 
                 If deleteRoot Then
@@ -3251,13 +3260,14 @@ Public NotInheritable Class AppHelper
         _web_request.Method = CallerVerifier.GetString2(-1144143748)
 
         Try
-            Dim _web_response As HttpWebResponse = _web_request.GetResponse()
+            Using _web_response As HttpWebResponse = _web_request.GetResponse()
 
             If _web_response.StatusCode.ToString() = CallerVerifier.GetString2(-1144143799) Then
                 Return True
             Else
                 Return False
             End If
+            End Using
 
         Catch
             Return False
