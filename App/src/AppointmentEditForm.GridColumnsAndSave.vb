@@ -162,7 +162,7 @@ Partial Public NotInheritable Class AppointmentEditForm
             sqt += DataAccess.GetLookUpEditText(CategoryLookup, False) + CallerVerifier.GetString2(-1144100262)
             Return sqt
         Catch
-            Return String.Empty
+            Throw
         End Try
     End Function
 
@@ -176,6 +176,8 @@ Partial Public NotInheritable Class AppointmentEditForm
             ProductGridView.CloseEditor()
             If ProductGridView.UpdateCurrentRow() Then
                 If MainGridView.DataRowCount = 0 Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144209907)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning) : Exit Sub
+            Else
+                Exit Sub
             End If
             Dim rowIndex As Integer, innerIndex As Integer
             Dim groupNumber As Integer = 0
@@ -222,6 +224,7 @@ Partial Public NotInheritable Class AppointmentEditForm
                 _scripts.Add(GridHelper.BuildUpdateScript(MainGridView, CallerVerifier.GetString2(-1144212402), CallerVerifier.GetString2(-1144101327), _columnLists, _columnNames, _filterValues, _captions, _extraValues, False))
             Next
         Catch
+            Throw
         End Try
     End Sub
 
@@ -257,9 +260,10 @@ Partial Public NotInheritable Class AppointmentEditForm
 
     Private Sub OnCustomerSearchClick(sender As Object, e As EventArgs) Handles SearchButton.Click
         Try
-            Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CustomerLookup)
-            Me.AddOwnedForm(selectionForm)
-            selectionForm.ShowDialog()
+            Using selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CustomerLookup)
+                Me.AddOwnedForm(selectionForm)
+                selectionForm.ShowDialog()
+            End Using
         Catch
         End Try
     End Sub
