@@ -6,9 +6,10 @@ Partial Class AppointmentEditForm
     Private Sub RegionListButton_Click(sender As Object, e As EventArgs)
         Try
             ' The picker is owned by this form and shown modally at 1024×728.
-            Dim picker As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, RegionLookup)
-            Me.AddOwnedForm(picker)
-            picker.ShowDialog()
+            Using picker As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, RegionLookup)
+                Me.AddOwnedForm(picker)
+                picker.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -16,9 +17,10 @@ Partial Class AppointmentEditForm
 
     Private Sub ProductListButton_Click(sender As Object, e As EventArgs)
         Try
-            Dim picker As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, ProductLookup)
-            Me.AddOwnedForm(picker)
-            picker.ShowDialog()
+            Using picker As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, ProductLookup)
+                Me.AddOwnedForm(picker)
+                picker.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -45,7 +47,7 @@ Partial Class AppointmentEditForm
             End If
             Return
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(Me, ex.Message)
         End Try
     End Sub
 
@@ -123,7 +125,8 @@ Partial Class AppointmentEditForm
 
             Return
         Catch ex As Exception
-
+            StatusLookup.EditValue = DBNull.Value
+            DevExpress.XtraEditors.XtraMessageBox.Show(Me, ex.Message)
         End Try
     End Sub
 
