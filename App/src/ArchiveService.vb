@@ -170,6 +170,7 @@ Public NotInheritable Class ArchiveService
                     ' Only the entry's file name is used, so the folder structure is flattened.
                     ' Same-named entries from different folders overwrite each other, and the last
                     ' one wins.
+                    If String.IsNullOrEmpty(entry.Name) Then Continue For
                     Dim entryPath As String = AppHelper.CombinePathSegments(outputFolder, entry.Name)
                     entry.ExtractToFile(entryPath, True)
                 Next
@@ -183,15 +184,17 @@ Public NotInheritable Class ArchiveService
 
     Public Shared Function ZipDirectoryContents(ByVal folderPath As String, existingZipFilePath As String, append As Boolean) As Boolean
         Try
-            ' FileMode.Create replaces any file at this path, so its earlier contents are
-            ' discarded.
-            Using fileStream As New FileStream(existingZipFilePath, FileMode.Create)
+            ' Without append, FileMode.Create replaces any file at this path, so its earlier
+            ' contents are discarded. With append, the existing archive is opened and updated.
+            Using fileStream As New FileStream(existingZipFilePath, If(append, FileMode.OpenOrCreate, FileMode.Create))
                 ' Buat objek ZipArchive dalam mode Create untuk menambahkan file.
-                Using zipArchive As New ZipArchive(fileStream, ZipArchiveMode.Create)
+                Using zipArchive As New ZipArchive(fileStream, If(append, ZipArchiveMode.Update, ZipArchiveMode.Create))
                     ' Tambahkan semua file dalam folder "folderPath" ke file.
                     For Each filePath As String In Directory.GetFiles(folderPath)
                         Dim fileNameWithoutPath As String = Path.GetFileName(filePath)
                         ' Tambahkan file ke arsip
+                        ' An entry of the same name is replaced, so the archive holds each name once.
+                        If append Then zipArchive.GetEntry(fileNameWithoutPath)?.Delete()
                         Dim zipEntry As ZipArchiveEntry = zipArchive.CreateEntry(fileNameWithoutPath)
                         ' Ubah periode pembuatan file dalam arsip agar sesuai
                         zipEntry.LastWriteTime = File.GetLastWriteTime(filePath)
@@ -429,8 +432,10 @@ Public NotInheritable Class ArchiveService
             ' newFileName.Length is converted to Boolean, so this holds when both names are
             ' non-empty. And evaluates both sides.
             If currentFileName.Length > 0 And newFileName.Length Then
-                If File.Exists(newFileName) Then
-                    My.Computer.FileSystem.DeleteFile(currentFileName)
+                ' The file that blocks the rename is the one with the new name in the same folder.
+                Dim targetFile As String = Path.Combine(Path.GetDirectoryName(currentFileName), newFileName)
+                If File.Exists(targetFile) Then
+                    My.Computer.FileSystem.DeleteFile(targetFile)
                 End If
                 ' RenameFile takes a bare file name as the new name and keeps the file in its
                 ' folder. A name that contains a path throws, and the function returns False.
