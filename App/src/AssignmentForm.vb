@@ -45,7 +45,7 @@ Public NotInheritable Class AssignmentForm
                     Dim Sql = String.Empty
                     Dim Tabela = New DataTable
 
-                    Sql = "SELECT A.CODIGO, (A.CODIGO || ' - ' || A.NOME) AS NOME FROM WOOCOMM WHERE SELLER = " & CInt(SourceLookUp.EditValue).ToString & " ORDER BY A.Nome"
+                    Sql = "SELECT A.CODIGO, (A.CODIGO || ' - ' || A.NOME) AS NOME FROM WOOCOMM A WHERE A.SELLER = " & CInt(SourceLookUp.EditValue).ToString & " ORDER BY A.Nome"
                     Tabela = DataAccess2.FillDataTable(Sql, "Tabela")
                     ' Only a Nothing result stops here. An empty table passes, the loop runs zero
                     ' times, and the commit writes nothing.
@@ -72,7 +72,7 @@ Public NotInheritable Class AssignmentForm
                     Try
                         For Each dr As DataRow In Tabela.Rows
                             Sql = "INSERT INTO PCCLIENT (CODCLI, CODPRACA, DTCADASTRO, CODVENDA, CODFILIAL) VALUES " & _
-                                 "(@CODCLI, 1, @CODIGO, " & AppHelper.FormatQuotedDate(DatePicker.Text) & ",1)"
+                                 "(@CODCLI, 1, " & AppHelper.FormatQuotedDate(DatePicker.Text) & ", @CODIGO, 1)"
 
                             Comando.CommandText = Sql
                             ' The same command object is reused for every statement, so parameters
@@ -93,7 +93,7 @@ Public NotInheritable Class AssignmentForm
                                     ' row's CODIGO get a link row; the others are skipped.
                                     If dr_filial("CODIGO") = dr("CODIGO") Then
                                         Sql = "INSERT INTO PCCLIENTFV (CODCLI, CODFILIAL, CODREPRES) VALUES " & _
-                                        "(@CODCLI, @CODIGO, @SELLER, @FILIAL)"
+                                        "(@CODCLI, @FILIAL, @SELLER)"
                                         Comando.CommandText = Sql
                                         Comando.Parameters.Clear()
                                         Comando.Parameters.AddWithValue("@CODCLI", i)
