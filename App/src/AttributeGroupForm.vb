@@ -49,12 +49,14 @@ Public NotInheritable Class AttributeGroupForm
                                                             TranslationModule.Translate("Nesaglabātas izmaiņas"),
                                                             MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 ' CloseEditor pushes the open cell value into the row. If UpdateCurrentRow fails
-                ' validation it returns False, nothing is saved, and the form still closes.
+                ' validation it returns False, nothing is saved, and the form stays open.
                 If answer = System.Windows.Forms.DialogResult.Yes Then
                     MainGridView.CloseEditor()
                     If MainGridView.UpdateCurrentRow() Then
                         ' False skips the reload, since the form is closing.
                         Save(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = System.Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the form open with its changes.
@@ -95,6 +97,11 @@ Public NotInheritable Class AttributeGroupForm
         Else
             AutoFilterItem.Visibility = Global.DevExpress.XtraBars.BarItemVisibility.Never
         End If
+        If show_AddNew Then
+            AddItem.Visibility = Global.DevExpress.XtraBars.BarItemVisibility.Always
+        Else
+            AddItem.Visibility = Global.DevExpress.XtraBars.BarItemVisibility.Never
+        End If
 
     End Sub
 
@@ -124,6 +131,7 @@ Public NotInheritable Class AttributeGroupForm
             If Model1.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Skatīt un labot pielietotājus"), TranslationModule.Translate("Nav ielasīti dati"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("attribute_group_id", "ID", Model1)
@@ -177,6 +185,7 @@ Public NotInheritable Class AttributeGroupForm
 
             MainGrid.DataSource = DataAccess2.FillDataTable(ViewName, "Data")
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The wait form is closed in Finally, so a failed load does not leave it on screen.
             SplashScreenManager.CloseForm(False)
@@ -337,7 +346,7 @@ Public NotInheritable Class AttributeGroupForm
                 tmp_MainView_GridView.AddNewRow()
                 tmp_MainView_GridView.SetRowCellValue(tmp_MainView_GridView.FocusedRowHandle, tmp_MainView_GridView.Columns("attribute_group_id"), MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("attribute_group_id")))
                 tmp_MainView_GridView.SetRowCellValue(tmp_MainView_GridView.FocusedRowHandle, tmp_MainView_GridView.Columns("debit_GUID"), guidList(ind))
-                tmp_MainView_GridView.SetRowCellValue(tmp_MainView_GridView.FocusedRowHandle, tmp_MainView_GridView.Columns("visibility"), MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("attribute_name")))
+                tmp_MainView_GridView.SetRowCellValue(tmp_MainView_GridView.FocusedRowHandle, tmp_MainView_GridView.Columns("visibility"), MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("visibility")))
                 tmp_MainView_GridView.UpdateCurrentRow()
             Next ind
             tmp_MainView_GridView.EndUpdate()
