@@ -23,6 +23,7 @@ Public NotInheritable Class BackupForm
             Dim drAll As OleDbDataReader
             Using zip As New ZipFile
                 drAll = DataAccess2.ExecuteReaderOnDatabase(DataAccess.BaseUrl, MainMenuHelper.DatabaseName, "Select * From tblSubBackups")
+                Try
 
                 If drAll.HasRows Then
                     While drAll.Read
@@ -39,7 +40,9 @@ Public NotInheritable Class BackupForm
                 zip.AddFile(MainMenuHelper.DatabaseName, String.Empty)
                 zip.Save(PathTextEdit.Text)
 
+                Finally
                 drAll.Close()
+                End Try
             End Using
 
             SplashScreenManager.CloseForm(False)
