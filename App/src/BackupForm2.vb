@@ -678,6 +678,9 @@ Public NotInheritable Class BackupForm2
                         ' A failed database backup is only logged. The registry export and config
                         ' files are still zipped and mailed.
                         Me.LogList.Items.Insert(0, "Error backing up database: " & ek.Message.ToString())
+                    Finally
+                        If sqc IsNot Nothing Then sqc.Dispose()
+                        If con IsNot Nothing Then con.Dispose()
                     End Try
                 End If
             Else
