@@ -76,13 +76,13 @@ Public NotInheritable Class BalanceCalculator
             If foundId > 0 Then
                 Dim objectId As Integer = DataAccess2.ExecuteScalarInt("select codobj from tbl_bidp where numi=" & foundId & "")
                 Dim workId As Integer = DataAccess2.ExecuteScalarInt("select cvni from tbl_bidp where numi=" & foundId & "")
-                query = "select objname,rs from tbl_obk where numi =" & objectId & ""
+                query = "select numi from tbl_obk where numi =" & objectId & ""
                 objectIds = DataAccess2.ReadStringList(query)
                 If objectIds.Count = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("thông tin vật tư không thành công"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return Nothing
                 End If
-                query = "select cvname from tbl_cv where numi =" & objectId & ""
+                query = "select objname from tbl_obk where numi =" & objectId & ""
                 objectNames = DataAccess2.ReadStringList(query)
                 If workId > 0 Then
                     query = "select objname,rs from tbl_obk where numi =" & workId & ""
@@ -155,7 +155,7 @@ Public NotInheritable Class BalanceCalculator
                             Dim targetRow As DataRow = table.Rows.Find(New Object() {row("obj"), 0})
                             If targetRow IsNot Nothing Then
                                 targetRow.BeginEdit()
-                                targetRow("slcn") = row("pricexr")
+                                targetRow("slcn") = row("pricexrn")
                                 targetRow.EndEdit()
                             End If
                         Next
@@ -167,7 +167,7 @@ Public NotInheritable Class BalanceCalculator
                             Dim targetRow As DataRow = table.Rows.Find(New Object() {row("obj"), 0})
                             If targetRow IsNot Nothing Then
                                 targetRow.BeginEdit()
-                                targetRow("slc") = row("pricexr")
+                                targetRow("slc") = row("rs")
                                 targetRow.EndEdit()
                             End If
                         Next
@@ -179,7 +179,7 @@ Public NotInheritable Class BalanceCalculator
                             Dim targetRow As DataRow = table.Rows.Find(New Object() {row("obj"), 0})
                             If targetRow IsNot Nothing Then
                                 targetRow.BeginEdit()
-                                targetRow("slt") = row("pricexr")
+                                targetRow("slt") = row("rs")
                                 targetRow.EndEdit()
                             End If
                         Next
@@ -218,7 +218,7 @@ Public NotInheritable Class BalanceCalculator
                             Dim targetRow As DataRow = table.Rows.Find(New Object() {row("obj"), row("cvn")})
                             If targetRow IsNot Nothing Then
                                 targetRow.BeginEdit()
-                                targetRow("slc") = row("pricexr")
+                                targetRow("slc") = row("rs")
                                 targetRow.EndEdit()
                             End If
                         Next
@@ -230,7 +230,7 @@ Public NotInheritable Class BalanceCalculator
                             Dim targetRow As DataRow = table.Rows.Find(New Object() {row("obj"), row("cvn")})
                             If targetRow IsNot Nothing Then
                                 targetRow.BeginEdit()
-                                targetRow("slt") = row("pricexr")
+                                targetRow("slt") = row("rs")
                                 targetRow.EndEdit()
                             End If
                         Next
