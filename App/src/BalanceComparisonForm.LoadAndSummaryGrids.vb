@@ -142,9 +142,9 @@ Partial Public NotInheritable Class BalanceComparisonForm
                                          AppHelper.FormatQuotedDate(yr), AppHelper.FormatQuotedDate(moy))
 
             resltBazoume = DataAccess2.FillDataTable(_queryText, CallerVerifier.GetString2(-1144031639))
-            resltBazoume.PrimaryKey = {resltBazoume.Columns(CallerVerifier.GetString2(-1144101327))}
 
             If resltBazoume IsNot Nothing Then
+                resltBazoume.PrimaryKey = {resltBazoume.Columns(CallerVerifier.GetString2(-1144101327))}
 
                 For Each _currentRow In reslt.Rows
                     _matchedRow = resltBazoume.Rows.Find(_currentRow.Item(CallerVerifier.GetString2(-1144101327)))
@@ -302,9 +302,8 @@ Partial Public NotInheritable Class BalanceComparisonForm
 
             cfopDateDimosix2 = DataAccess2.FillDataTable(_queryText, CallerVerifier.GetString2(-1144031639))
 
-            cfopDateDimosix2.PrimaryKey = {cfopDateDimosix2.Columns(CallerVerifier.GetString2(-1144101327))}
-
             If cfopDateDimosix2 IsNot Nothing Then
+                cfopDateDimosix2.PrimaryKey = {cfopDateDimosix2.Columns(CallerVerifier.GetString2(-1144101327))}
 
                 For Each _currentRow In cfopDateDimosix.Rows
 
