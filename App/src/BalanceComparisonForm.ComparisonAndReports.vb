@@ -263,6 +263,7 @@ Partial Public NotInheritable Class BalanceComparisonForm
             If StatusLookUp.EditValue = 1 Then
                 PrimaryLookUp.Enabled = True
             ElseIf StatusLookUp.EditValue = 2 Then
+                PrimaryLookUp.Enabled = True
                 SecondaryLookUp.Enabled = True
             Else
                 EndDate.Enabled = True
