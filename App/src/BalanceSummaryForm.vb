@@ -187,7 +187,8 @@ Public NotInheritable Class BalanceSummaryForm
                 Me.AddOwnedForm(fr)
                 fr.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -214,7 +215,8 @@ Public NotInheritable Class BalanceSummaryForm
                 Me.AddOwnedForm(fr)
                 fr.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -242,7 +244,8 @@ Public NotInheritable Class BalanceSummaryForm
                 Me.AddOwnedForm(fr)
                 fr.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -271,7 +274,8 @@ Public NotInheritable Class BalanceSummaryForm
 
             End If
 
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
