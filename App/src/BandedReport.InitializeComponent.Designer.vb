@@ -322,7 +322,7 @@ Partial Public NotInheritable Class BandedReport
         Me.pageInfo1.LocationFloat = New DevExpress.Utils.PointFloat(547.1123!, 6.750027!)
         Me.pageInfo1.Name = "XrPageInfo3"
         Me.pageInfo1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
-        Me.pageInfo1.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
+        Me.pageInfo1.PageInfo = DevExpress.XtraPrinting.PageInfo.NumberOfTotal
         Me.pageInfo1.SizeF = New System.Drawing.SizeF(245.8877!, 17.83335!)
         Me.pageInfo1.StylePriority.UseFont = False
         Me.pageInfo1.StylePriority.UseTextAlignment = False
