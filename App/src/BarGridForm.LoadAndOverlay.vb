@@ -32,9 +32,9 @@ Partial Public NotInheritable Class BarGridForm
 
   Private Sub CloseOverlayHandle(handle As IOverlaySplashScreenHandle)
 
-    ' Closes the overlay stored in _splashHandle, and does nothing when that field is Nothing.
-    If _splashHandle IsNot Nothing Then
-      SplashScreenManager.CloseOverlayForm(_splashHandle)
+    ' Closes the overlay passed in handle, and does nothing when it is Nothing.
+    If handle IsNot Nothing Then
+      SplashScreenManager.CloseOverlayForm(handle)
     End If
 
   End Sub
@@ -64,6 +64,7 @@ Partial Public NotInheritable Class BarGridForm
 
         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & Ilgilimodul & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
+        Return
 
       End If
 
