@@ -13,8 +13,8 @@ Partial Public NotInheritable Class BarGridForm
 
         Try
             ' GetDataRow returns Nothing when no data row is focused, such as on an empty grid or
-            ' a group row. The next line then throws, and the empty Catch makes the click do
-            ' nothing.
+            ' a group row. The next line then throws, and the Catch shows the error as a timed
+            ' alert.
             Dim dr As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
 
 
@@ -28,7 +28,8 @@ Partial Public NotInheritable Class BarGridForm
             Else
                 FormLauncher.ShowGridExportDialog(Me, iShopID, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -104,13 +105,13 @@ Partial Public NotInheritable Class BarGridForm
 
         Try
             Dim dr As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
-            ' CInt throws on DBNull or a missing row. The exception is swallowed, so nothing
-            ' opens.
+            ' CInt throws on DBNull or a missing row. The exception is shown as a timed alert and
+            ' nothing opens.
             FormLauncher.OpenEntityView(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
 
 
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -185,7 +186,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostWithPriceCheck(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -196,7 +198,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostDebitNote(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -231,7 +234,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostAdjustmentCredit(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -254,7 +258,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostBulkTransfer(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, True) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -292,10 +297,10 @@ Partial Public NotInheritable Class BarGridForm
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144049414)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Catch ex As Exception
-
+                GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             End Try
         Finally
-            ' Runs on every path, including exceptions swallowed by the inner Catch, so the wait
+            ' Runs on every path, including exceptions handled by the inner Catch, so the wait
             ' form cannot stay on screen.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -360,7 +365,7 @@ Partial Public NotInheritable Class BarGridForm
             End If
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -452,8 +457,8 @@ Partial Public NotInheritable Class BarGridForm
             End If
 
         Catch ex As Exception
-            ' Unlike DeleteSelectedRowsA, a failure here is shown to the user for 10 s with a
-            ' prefix.
+            ' As in DeleteSelectedRowsA, a failure here is shown to the user for 10 s, here with
+            ' a prefix.
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144461037) & ex.Message.ToString, 10000)
         End Try
 
