@@ -7,7 +7,8 @@ Public NotInheritable Class BarcodeScannerForm
     Private Sub btnActivar(sender As Object, e As EventArgs) Handles StartButton.Click
         Try
             CameraControl.Start()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
