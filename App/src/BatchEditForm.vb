@@ -74,13 +74,13 @@ Public NotInheritable Class BatchEditForm
     Private Sub ApplyThirdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyThirdButton.Click
         If Not GridHelper.ValidateLookUpEdit(ThirdLookup, String.Empty, False, False) Then XtraMessageBox.Show(TranslationModule.Translate("aybq_Cari Kodu Girilmemiş...Lütfen Bir Cari Kodu Seçiniz"), TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
         selectedValue = ThirdLookup.EditValue.ToString
-        updateSql = "update www_sanal_magaza_urun set ayas='" + SqlLiteral(selectedValue) + "'  where ayas='" + SqlLiteral(dest) + "'"
+        updateSql = "update www_sanal_magaza_urun set ayas='" + SqlLiteral(selectedValue) + "'  where ayas in (" + DestInList() + ")"
         ApplyUpdate(updateSql)
     End Sub
     Private Sub LookupApplyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LookupApplyButton.Click
         If Not GridHelper.ValidateLookUpEdit(FourthLookup, String.Empty, False, False) Then XtraMessageBox.Show(TranslationModule.Translate("aybq_Cari Kodu Girilmemiş...Lütfen Bir Cari Kodu Seçiniz"), TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
         selectedValue = FourthLookup.EditValue.ToString
-        updateSql = "update stok_urun set ayas='" + SqlLiteral(selectedValue) + "'  where ayas='" + SqlLiteral(dest) + "'"
+        updateSql = "update stok_urun set ayas='" + SqlLiteral(selectedValue) + "'  where ayas in (" + DestInList() + ")"
         ApplyUpdate(updateSql)
     End Sub
     Private Sub ApplyListButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyListButton.Click
@@ -110,23 +110,23 @@ Public NotInheritable Class BatchEditForm
         End Try
     End Sub
     Private Sub FifthApplyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthApplyButton.Click
-        updateSql = "update stok_urun set ieo='" + SqlLiteral(GridHelper.GetLookUpEditText(FifthLookup, False)) + "'  where ayas='" + SqlLiteral(dest) + "'"
+        updateSql = "update stok_urun set ieo='" + SqlLiteral(GridHelper.GetLookUpEditText(FifthLookup, False)) + "'  where ayas in (" + DestInList() + ")"
         ApplyUpdate(updateSql)
     End Sub
     Private Sub SixthApplyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixthApplyButton.Click
-        updateSql = "update stok_urun set ix='" + SqlLiteral(GridHelper.GetLookUpEditText(SixthLookup, False)) + "'  where ayas='" + SqlLiteral(dest) + "'"
+        updateSql = "update stok_urun set ix='" + SqlLiteral(GridHelper.GetLookUpEditText(SixthLookup, False)) + "'  where ayas in (" + DestInList() + ")"
         ApplyUpdate(updateSql)
     End Sub
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         If SuffixTextBox.EditValue = 0 Then
-            updateSql = "update www_sanal_magaza_urun set aci=" + AppHelper.EscapeQuotes(NameTextBox.Text) + ",ayaz=" + If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + " ", String.Empty) + "'  where ayas='" + SqlLiteral(dest) + "'"
+            updateSql = "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" + If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + " ", String.Empty) + "'  where ayas='" + SqlLiteral(dest) + "'"
         ElseIf DataAccess.IsDirty Then
             updateSql =
-                "update www_sanal_magaza_urun set aci=" + AppHelper.EscapeQuotes(NameTextBox.Text) + ",ayaz=" &
+                "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" &
                 If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + "+" & SqlLiteral(SuffixTextBox.EditValue) & " ", String.Empty) & "'  where ayas='" &
                 SqlLiteral(dest) & "'"
         Else
-            updateSql = "update www_sanal_magaza_urun set aci=" + AppHelper.EscapeQuotes(NameTextBox.Text) + ",ayaz=" &
+            updateSql = "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" &
                     If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + "-" & SqlLiteral(SuffixTextBox.EditValue) & " ", String.Empty) &
                     "'  where ayas='" & SqlLiteral(dest) & "'"
         End If
@@ -139,6 +139,13 @@ Public NotInheritable Class BatchEditForm
     End Sub
     Private Shared Function SqlLiteral(ByVal value As Object) As String
         Return Convert.ToString(value).Replace("'", "''")
+    End Function
+    Private Function DestInList() As String
+        Dim quoted As New List(Of String)
+        For Each part As String In destParts
+            quoted.Add("'" + SqlLiteral(part) + "'")
+        Next
+        Return String.Join(",", quoted)
     End Function
     Private Sub ApplyUpdate(ByVal sql As String)
         Dim msj As String = String.Format(TranslationModule.Translate("aycf_Toplam {0}  Ürüne Uygulamayı Onaylıyor musunuz...!"), destParts.Length)
