@@ -164,9 +164,10 @@ Partial NotInheritable Class BatchEntryForm
             Dim lastRow As Integer = grdSPrice.DataRowCount - 1
             For rowIndex = 0 To lastRow
 
-                ' A row with no id fails this conversion and ends the loop, so the rows after it
-                ' keep their old values.
-                id = CInt(grdSPrice.GetRowCellValue(rowIndex, idColumn))
+                ' A row with no id is skipped, so the rows after it are still refreshed.
+                Dim idValue As Object = grdSPrice.GetRowCellValue(rowIndex, idColumn)
+                If idValue Is Nothing OrElse IsDBNull(idValue) OrElse idValue.ToString() = String.Empty Then Continue For
+                id = CInt(idValue)
                 grdSPrice.SetRowCellValue(rowIndex, targetColumn, ExportHelper.ReadDecimalForId(id))
             Next
         Catch ex As Exception
@@ -250,7 +251,8 @@ Partial NotInheritable Class BatchEntryForm
 
     Private Sub ShowFocusedDetail(ByVal sender As Object, ByVal e As EventArgs)
         ' The DBNull check guards the CInt below. A row without an id opens nothing.
-        If grdSPrice.GetRowCellValue(grdSPrice.FocusedRowHandle, grdSPrice.Columns(CallerVerifier.GetString2(-1144853677))) IsNot DBNull.Value Then
+        Dim idValue As Object = grdSPrice.GetRowCellValue(grdSPrice.FocusedRowHandle, grdSPrice.Columns(CallerVerifier.GetString2(-1144853677)))
+        If idValue IsNot Nothing AndAlso idValue IsNot DBNull.Value Then
 
             FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(grdSPrice.GetRowCellValue(grdSPrice.FocusedRowHandle, grdSPrice.Columns(CallerVerifier.GetString2(-1144853677)))), gridSPrice,
                   String.Empty, Nothing, False, Nothing, grdSPrice, Nothing, Nothing)
