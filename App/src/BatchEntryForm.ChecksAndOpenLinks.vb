@@ -101,6 +101,7 @@ Partial Public NotInheritable Class BatchEntryForm
             End While
             Return iCount
         Catch ex As Exception
+            Throw
         End Try
         Return 0
     End Function
