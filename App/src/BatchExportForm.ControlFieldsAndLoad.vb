@@ -95,6 +95,7 @@ Partial Public NotInheritable Class BatchExportForm
         detailForm.Show()
       End If
     Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
     End Try
   End Sub
 
@@ -111,6 +112,7 @@ Partial Public NotInheritable Class BatchExportForm
         editForm.Show()
       End If
     Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
     End Try
   End Sub
 
@@ -123,6 +125,7 @@ Partial Public NotInheritable Class BatchExportForm
         detailForm.Show()
       End If
     Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
     End Try
   End Sub
 
@@ -135,6 +138,7 @@ Partial Public NotInheritable Class BatchExportForm
         editForm.Show()
       End If
     Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
     End Try
   End Sub
 
