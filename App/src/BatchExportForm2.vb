@@ -132,7 +132,7 @@ Public Class BatchExportForm2
                 ProgressBar.Update()
 
                 If FetchOnlineCheck.Checked Then
-                    DataAccess.BaseUrl = "select codfiscal As RO from fact_contract_service  where nevoie_clienti In('" & num(i).Trim.ToString.Replace("'", "''") & "')"
+                    DataAccess.BaseUrl = "select codfiscal As RO from fact_contract_service  where codclcmserv In('" & num(i).Trim.ToString.Replace("'", "''") & "')"
                     Dim result As String = DataAccess2.ExecuteScalarString(DataAccess.BaseUrl)
                     If StripSpacesCheck.Checked Then result = System.Text.RegularExpressions.Regex.Replace(result, "[A-Za-z]", String.Empty)
                     ' PadLeft only adds characters and never truncates. "123" with width 6 becomes
@@ -149,11 +149,11 @@ Public Class BatchExportForm2
                 ' The prefix is added after padding, so the width covers only the numeric part.
                 ' For example, prefix "RO", width 6 and "123" give "RO000123".
                 ClientID = PrefixEdit.Text + ClientID
-                ' The CTE limits the update to rows whose nevoie_clienti matches the selected
+                ' The CTE limits the update to rows whose codclcmserv matches the selected
                 ' value. The <> filter leaves rows that already hold the new code untouched, so
                 ' running the batch again changes nothing. Single quotes are doubled to keep each
                 ' value inside its SQL string literal.
-                script = ";with sel as (select codclcmserv from fact_contract_service where nevoie_clienti in('" + num(i).Trim.Replace("'", "''") + "')) update sel set codclcmserv = '" & ClientID.Replace("'", "''") & "' where codclcmserv <> '" & ClientID.Replace("'", "''") & "'"
+                script = ";with sel as (select codclcmserv from fact_contract_service where codclcmserv in('" + num(i).Trim.Replace("'", "''") + "')) update sel set codclcmserv = '" & ClientID.Replace("'", "''") & "' where codclcmserv <> '" & ClientID.Replace("'", "''") & "'"
                 res.Add(script)
             Next
 
@@ -195,6 +195,7 @@ Public Class BatchExportForm2
                 Frm.Show()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Avertisment"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
