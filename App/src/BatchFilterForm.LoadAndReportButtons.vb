@@ -264,6 +264,8 @@ Partial Public NotInheritable Class BatchFilterForm
             ActionButton16.Enabled = True
 
         Catch ex As Exception
+            ActionButton16.Enabled = True
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
