@@ -50,7 +50,7 @@ Partial Public NotInheritable Class BatchFilterForm
             Dim i_cnt As Integer = 0
             ProgressBar1.Properties.Step = 1
             ProgressBar1.Properties.PercentView = False
-            ProgressBar1.Properties.Maximum = dt_temptable.Rows.Count
+            ProgressBar1.Properties.Maximum = dt_temptable.Rows.Count * 2
             ProgressBar1.Properties.Minimum = 0
             ProgressBar1.EditValue = 0
 
