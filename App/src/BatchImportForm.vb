@@ -280,6 +280,7 @@ Public Class BatchImportForm
 
                         cmd.CommandText = CallerVerifier.GetString2(-1144354481)
                         Me.documentKey = cmd.ExecuteScalar()
+                        Me.SecondaryProgressBar.EditValue = 0
 
                         If Me.documentKey > 0 Then
                             createdKeys.Add(Me.documentKey)
@@ -306,6 +307,7 @@ Public Class BatchImportForm
                                     Me.updateSql &= CallerVerifier.GetString2(-1144066343) & lineNo.ToString
                                 Catch
                                     DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("คู่ค้า {0} มีปัญหาบางประการไม่สามารถทำรายการได้"), itemCode), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    Throw
                                 End Try
 
                                 Try
@@ -315,6 +317,7 @@ Public Class BatchImportForm
                                     Me.updateSql += CallerVerifier.GetString2(-1144066343) & IIf(lineNo = 0, CallerVerifier.GetString2(-1144224437), lineNo.ToString)
                                 Catch ex As Exception
                                     GridHelper.ShowTimedAlert("ส่วนลคท้ายบิล" & ex.Message.ToString, 10000)
+                                    Throw
                                 End Try
 
                                 Me.sqlText = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & Me.destinationItems(w) & CallerVerifier.GetString2(-1144100262)
@@ -391,9 +394,11 @@ Public Class BatchImportForm
                         End If
                     Next
 
+                    Dim committed As Boolean = False
                     Try
                         '###########################################################
                         transaction.Commit()
+                        committed = True
                         createdKeyList = GridHelper.JoinIntegerList(createdKeys, CallerVerifier.GetString2(-1144066343), True)
 
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False) = 1 Then
@@ -413,9 +418,10 @@ Public Class BatchImportForm
                         Me.ResultButton.Enabled = True
                         Return True
                     Catch ex As Exception
-                        transaction.Rollback()
+                        If Not committed Then transaction.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Return False
+                        If committed Then Me.ResultButton.Enabled = True
+                        Return committed
                     Finally
                         conn.Close()
                     End Try
@@ -553,6 +559,7 @@ Public Class BatchImportForm
                                     Me.updateSql &= CallerVerifier.GetString2(-1144066343) & lineNo.ToString
                                 Catch
                                     DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("คู่ค้า {0} มีปัญหาบางประการไม่สามารถทำรายการได้"), itemCode), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    Throw
                                 End Try
                                 Try
                                     Me.sqlText = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144127086), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143436126) & Me.destinationItems(w) & CallerVerifier.GetString2(-1144100262)
@@ -561,6 +568,7 @@ Public Class BatchImportForm
                                     Me.updateSql += CallerVerifier.GetString2(-1144066343) & IIf(lineNo = 0, CallerVerifier.GetString2(-1144224437), lineNo.ToString)
                                 Catch ex As Exception
                                     GridHelper.ShowTimedAlert("ส่วนลคท้ายบิล" & ex.Message.ToString, 10000)
+                                    Throw
                                 End Try
                                 Me.sqlText = CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & Me.destinationItems(w) & CallerVerifier.GetString2(-1144100262)
                                 cmd.CommandText = Me.sqlText
@@ -635,9 +643,11 @@ Public Class BatchImportForm
 
                     Next
 
+                    Dim committed As Boolean = False
                     Try
                         '###########################################################
                         transaction.Commit()
+                        committed = True
                         createdKeyList = GridHelper.JoinIntegerList(createdKeys, CallerVerifier.GetString2(-1144066343), True)
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False) = 1 Then
                             Me.sqlText = CallerVerifier.GetString2(-1143114379) & Me.SourceSelector.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
@@ -657,9 +667,10 @@ Public Class BatchImportForm
                         Me.ResultButton.Enabled = True
                         Return True
                     Catch ex As Exception
-                        transaction.Rollback()
+                        If Not committed Then transaction.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Return False
+                        If committed Then Me.ResultButton.Enabled = True
+                        Return committed
                     Finally
                         conn.Close()
                     End Try
