@@ -191,22 +191,6 @@ Partial Public NotInheritable Class BatchImportForm2
                 Catch ex As Exception
                 End Try
                 Try
-                    ' This block writes the same element name and value as the one for
-                    ' SeventhTextBox above, so the file holds this pair twice.
-                    writer.WriteStartElement(CallerVerifier.GetString2(-1143563654))
-                    writer.WriteString(CStr(SeventhTextBox.EditValue))
-                    writer.WriteEndElement()
-                Catch ex As Exception
-                End Try
-                Try
-                    ' This block writes the same element name and value as the one for
-                    ' NinthTextBox above, so the file holds this pair twice.
-                    writer.WriteStartElement(CallerVerifier.GetString2(-1143563814))
-                    writer.WriteString(CStr(NinthTextBox.EditValue))
-                    writer.WriteEndElement()
-                Catch ex As Exception
-                End Try
-                Try
                     writer.WriteStartElement(CallerVerifier.GetString2(-1143563625))
                     writer.WriteString(CStr(SeventeenthTextBox.EditValue))
                     writer.WriteEndElement()
