@@ -134,6 +134,7 @@ Partial Public NotInheritable Class BatchPostingForm
             End If
 
             sqlConnection = New SqlConnection(DataAccess.ConnectionString)
+            Try
             sqlCommand = New SqlCommand
 
             If sqlConnection.State = ConnectionState.Closed Then
@@ -186,16 +187,19 @@ Partial Public NotInheritable Class BatchPostingForm
                 If _currentRow(CallerVerifier.GetString2(-1143172903)) > 0 And partnerId = 0 And MinimizeCheck.Checked Then
                     If Not IsDate(EndDate.EditValue) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        sqlTransaction.Rollback()
                         Return
                     End If
 
                     If Not GridHelper.ValidateLookUpEdit(LevelChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        sqlTransaction.Rollback()
                         Return
                     End If
 
                     If Not GridHelper.ValidateLookUpEdit(ModeChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        sqlTransaction.Rollback()
                         Return
                     End If
 
@@ -698,7 +702,7 @@ Partial Public NotInheritable Class BatchPostingForm
                                 grossUnitPrice = unitPrice + unitPrice * taxRate / 100
                                 itemSql += CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grossUnitPrice)
 
-                                netAmount = unitPrice
+                                netAmount = unitPrice * CDec(itemRow(CallerVerifier.GetString2(-1144123356)))
                                 discount = 0D
 
                                 baseAmount = Math.Round(netAmount - discount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
@@ -807,6 +811,9 @@ Partial Public NotInheritable Class BatchPostingForm
                 Return
             Finally
             End Try
+            Finally
+                sqlConnection.Dispose()
+            End Try
         End If
 
         If ShowLog.Checked Then
@@ -819,6 +826,7 @@ Partial Public NotInheritable Class BatchPostingForm
         End If
 
         oleConnection = New OleDbConnection(DataAccess2.ConnectionString)
+        Try
         oleCommand = New OleDbCommand
 
         If oleConnection.State = ConnectionState.Closed Then
@@ -1513,6 +1521,7 @@ Partial Public NotInheritable Class BatchPostingForm
                 GridHelper.ShowWarningNotice(String.Empty)
 
             Else
+                oleTransaction.Rollback()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143114443)), 5000)
             End If
 
@@ -1522,6 +1531,9 @@ Partial Public NotInheritable Class BatchPostingForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         Finally
+        End Try
+        Finally
+            oleConnection.Dispose()
         End Try
 
     End Sub
