@@ -28,6 +28,7 @@ Partial Public NotInheritable Class BatchPostingForm
             _queryText = CallerVerifier.GetString2(-1143114042) + DatabaseHelper.LineSeparator + CallerVerifier.GetString2(-1143114083) + CStr(idx) + CallerVerifier.GetString2(-1143114163)
             LoadRecordTable = DatabaseHelper.FillTable(_queryText, CallerVerifier.GetString2(-1143114199), DatabaseHelper.BuildRecordText(0, String.Empty))
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             LoadRecordTable = Nothing
         End Try
     End Function
@@ -44,7 +45,8 @@ Partial Public NotInheritable Class BatchPostingForm
             Else
                 Return 0
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return 0
         End Try
     End Function
