@@ -2,6 +2,7 @@ Partial Public NotInheritable Class BatchPostingForm2
 
     Private _rowId As Integer
     Private _newId As Integer
+    Private _isSettled As Boolean
     Private _codes As String()
     Public _mode As Integer = 0
     Public _levelCode As Byte = 0
@@ -178,6 +179,7 @@ Partial Public NotInheritable Class BatchPostingForm2
                         sql = CallerVerifier.GetString2(-1144355303) & documentNo.ToString & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = sql
                         Dim isSettled As Boolean = CBool(command.ExecuteScalar)
+                        _isSettled = isSettled
 
                         sql = CallerVerifier.GetString2(-1144354850) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = sql
@@ -373,6 +375,8 @@ Partial Public NotInheritable Class BatchPostingForm2
                         DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("~ Pemberitahuan ~"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         transaction.Rollback()
                         Exit Sub
+                    Finally
+                        connection.Close()
                     End Try
 
                     ''
@@ -411,6 +415,7 @@ Partial Public NotInheritable Class BatchPostingForm2
                         sql = CallerVerifier.GetString2(-1144355303) & documentNo.ToString & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = sql
                         Dim isSettled As Boolean = CBool(command.ExecuteScalar)
+                        _isSettled = isSettled
 
                         sql = CallerVerifier.GetString2(-1144349628) & LookUpEdit1.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         command.CommandText = sql
@@ -600,6 +605,8 @@ Partial Public NotInheritable Class BatchPostingForm2
                         DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("~ Pemberitahuan ~"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         transaction.Rollback()
                         Exit Sub
+                    Finally
+                        connection.Close()
                     End Try
                 End If
             End If
@@ -614,7 +621,7 @@ Partial Public NotInheritable Class BatchPostingForm2
         Dim sql As String
         Dim taxRate, netAmount As Decimal
         Dim baseAmount, grossAmount, discount, afterDiscount, taxAmount, discountRate, totalAmount As Decimal
-        Dim isSettled As Boolean
+        Dim isSettled As Boolean = _isSettled
         Try
             discountRate = 0D
             taxRate = 0D
@@ -857,6 +864,7 @@ Partial Public NotInheritable Class BatchPostingForm2
                         _levelCode = CByte(reader(CallerVerifier.GetString2(-1144295311)))
                     Else
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate("~ Pemberitahuan ~"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        reader.Close()
                         Exit Sub
                     End If
                     reader.Close()
@@ -868,6 +876,7 @@ Partial Public NotInheritable Class BatchPostingForm2
                         _levelCode = CByte(oleReader(CallerVerifier.GetString2(-1144295311)))
                     Else
                         DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate("~ Pemberitahuan ~"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        oleReader.Close()
                         Exit Sub
                     End If
                     oleReader.Close()
