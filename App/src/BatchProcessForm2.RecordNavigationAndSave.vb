@@ -239,7 +239,7 @@ Partial Public NotInheritable Class BatchProcessForm2
 
     ''' <summary>
     ''' With no unsaved edits this resets the window to a new record: auto-numbering on, id 0,
-    ''' search cleared, data reloaded. With edits, no answer resets the form.
+    ''' search cleared, data reloaded. With edits, No drops them and resets the form.
     ''' </summary>
     Private Sub DeleteRecord(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
@@ -250,6 +250,9 @@ Partial Public NotInheritable Class BatchProcessForm2
                     SavePendingRecord(Nothing, Nothing)
                 ElseIf dialogState = DialogResult.Cancel Then
                     Return
+                ElseIf dialogState = DialogResult.No Then
+                    _isModified = False
+                    DeleteRecord(sender, e)
                 End If
 
             Else
@@ -307,6 +310,8 @@ Partial Public NotInheritable Class BatchProcessForm2
     ''' in the Finally, so they also run after the no-row Exit Sub and after errors.
     ''' </summary>
     Private Sub LoadRecord()
+        Dim sqlReader As SqlDataReader = Nothing
+        Dim oleReader As OleDbDataReader = Nothing
         Try
             ' Cleared first so a failed category load does not leave the previous category's code
             ' on screen.
@@ -322,8 +327,6 @@ Partial Public NotInheritable Class BatchProcessForm2
                         & CallerVerifier.GetString2(-1144832919) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832906), CallerVerifier.GetString2(-1144100244)) _
                         & CallerVerifier.GetString2(-1144832960) & _categoryId.ToString & CallerVerifier.GetString2(-1144100262)
 
-                Dim sqlReader As SqlDataReader
-                Dim oleReader As OleDbDataReader
                 Dim noteText As String
                 Dim hintText As String
                 Dim codeText As String
@@ -398,6 +401,8 @@ Partial Public NotInheritable Class BatchProcessForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144507498) & ex.Message.ToString, 10000)
         Finally
+            If sqlReader IsNot Nothing Then sqlReader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             UpdateItemTag()
             ConfigureLookupEditor(True)
         End Try
