@@ -76,6 +76,7 @@ Partial Public NotInheritable Class BatchProcessForm2
 
                         ' Only the first returned row is used; if nothing matches, the four cells
                         ' keep their previous values.
+                        Try
                         If dr.HasRows Then
                             dr.Read()
                             Me.DetailGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144010669), dr(CallerVerifier.GetString2(-1144010669)))
@@ -86,13 +87,16 @@ Partial Public NotInheritable Class BatchProcessForm2
                             Me.DetailGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144223682), dr(CallerVerifier.GetString2(-1144223682)))
                         End If
 
+                        Finally
                         dr.Close()
+                        End Try
                         dr = Nothing
 
                     Else
 
                         Dim odr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, vx, True)
 
+                        Try
                         If odr.HasRows Then
                             odr.Read()
                             Me.DetailGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144010669), odr(CallerVerifier.GetString2(-1144010669)))
@@ -101,7 +105,9 @@ Partial Public NotInheritable Class BatchProcessForm2
                             Me.DetailGridView.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144223682), odr(CallerVerifier.GetString2(-1144223682)))
                         End If
 
+                        Finally
                         odr.Close()
+                        End Try
                         odr = Nothing
 
                     End If
@@ -451,7 +457,9 @@ Partial Public NotInheritable Class BatchProcessForm2
                 End If
             End If
 
-        Catch
+        Catch ex As Exception
+            e.Valid = False
+            e.ErrorText = ex.Message
         Finally
         End Try
     End Sub
