@@ -98,7 +98,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                             ' box. That exception ends here in the Catch alert.
                             Dim description As String = CallerVerifier.GetString2(-1144824087) & nameValue & CallerVerifier.GetString2(-1144118488) & CategoryLookUp().GetColumnValue(CallerVerifier.GetString2(-1144374720)) & CallerVerifier.GetString2(-1144104199) & FilterTextBox().Text & CallerVerifier.GetString2(-1144118488) & Format(Convert.ToInt32(ValueTextBox().Text), CallerVerifier.GetString2(-1144824080))
                             Dim editorForm As DataEditorForm = New DataEditorForm(0, 3, itemId, AppHelper.ParseIntOrZero(bill_no), CInt(IIf(_priority = -1, True, False)),
-                                            CBool(DetailGridView().GetRowCellValue(DetailGridView().FocusedRowHandle, DetailGridView().Columns(CallerVerifier.GetString2(-1144010669)))), sortValue, 0, CBool(description), String.Empty, 0)
+                                            CBool(DetailGridView().GetRowCellValue(DetailGridView().FocusedRowHandle, DetailGridView().Columns(CallerVerifier.GetString2(-1144010669)))), sortValue, 0, False, description, 0)
                             AddOwnedForm(editorForm)
                             editorForm.Show()
                         End If
