@@ -187,6 +187,7 @@ Partial Public NotInheritable Class BatchProcessForm2
 
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate("Erreur d'enregistrement - verifier les informations saisies"), TranslationModule.Translate("Comptabilisation"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Return False
                     End If
                     Return True
                 End If
