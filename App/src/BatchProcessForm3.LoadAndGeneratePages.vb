@@ -33,6 +33,7 @@ Partial Public NotInheritable Class BatchProcessForm3
     Friend WithEvents logDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents logLookup As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents logLabel As DevExpress.XtraEditors.LabelControl
+    Private isGenerating As Boolean
 
     ''' <summary>
     ''' Runs on load. ContextName must already hold the picked record ids, separated by commas. If
@@ -142,6 +143,8 @@ Partial Public NotInheritable Class BatchProcessForm3
     End Function
 
     Private Sub GeneratePages(sender As Object, e As EventArgs)
+        If isGenerating Then Exit Sub
+        isGenerating = True
         Try
             Dim id = GetSelectedMode()
             ' With no valid mode the run stops before the confirmation box, and nothing is
@@ -169,6 +172,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                     ' This lets the form repaint during the loop, and it also handles other
                     ' pending input while the loop runs.
                     Application.DoEvents()
+                    If IsDisposed OrElse Disposing Then Exit Sub
                     ' AutoSaveCheck decides which of the two DataAccess names goes into each
                     ' statement. IIf reads both names every time.
                     Sqlstring.Add(CallerVerifier.GetString2(-1144267864) + id + CallerVerifier.GetString2(-1144506537) & IIf(AutoSaveCheck.Checked, DataAccess.ExportFolderName, DataAccess.ConfigFileName) & CallerVerifier.GetString2(-1143198737) & SelectedItems(i) & CallerVerifier.GetString2(-1144100262))
@@ -190,6 +194,8 @@ Partial Public NotInheritable Class BatchProcessForm3
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            isGenerating = False
         End Try
     End Sub
 
