@@ -238,8 +238,13 @@ Partial Public NotInheritable Class BatchProcessForm3
                         Else
                             renamedCount += 1
                             My.Computer.FileSystem.RenameFile(filePath, newName)
-                            Dim updateSql As String = CStr("" & newPath & "" & row("") & "')")
-                            DataAccess2.ExecuteNonQueryWithProgress(updateSql, String.Empty, 0, 30)
+                            Dim updateSql As String = CStr("" & newPath.Replace("'", "''") & "" & row("") & "')")
+                            Try
+                                DataAccess2.ExecuteNonQueryWithProgress(updateSql, String.Empty, 0, 30)
+                            Catch
+                                My.Computer.FileSystem.RenameFile(newPath, Path.GetFileName(filePath))
+                                Throw
+                            End Try
                             GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(""), filePath, newName), ReportGridView, Nothing, String.Empty, False)
                         End If
                     ElseIf row("").ToString.Length > 0 Then
@@ -300,7 +305,7 @@ Partial Public NotInheritable Class BatchProcessForm3
                         Else
                             renamedCount += 1
                             My.Computer.FileSystem.RenameFile(filePath, newName)
-                            Dim updateSql As String = CStr("" & newPath & "" & row("") & "')")
+                            Dim updateSql As String = CStr("" & newPath.Replace("'", "''") & "" & row("") & "')")
                             DataAccess2.ExecuteNonQueryWithProgress(updateSql, String.Empty, 0, 30)
                             GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(""), filePath, newName), ReportGridView, Nothing, String.Empty, False)
                         End If
