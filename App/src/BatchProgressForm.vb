@@ -49,7 +49,7 @@ Partial Public NotInheritable Class BatchProgressForm
                 ProgressCountEdit.EditValue = li + 1
                 ProgressCountEdit.Refresh()
                 If dosyalar.Length > 15 Then
-                    If li = dosyalar.Length Then
+                    If li = dosyalar.Length - 1 Then
                         yuk = True
                     Else
                         yuk = False
