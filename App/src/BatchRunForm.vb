@@ -159,13 +159,14 @@ Public NotInheritable Class BatchRunForm
                 ProgressBar.Properties.Maximum = fields_ids_del_.Length
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
-                ' Unlike the other loops, there is no blank check here, so an empty entry still
-                ' adds a delete line.
+                ' Like the other loops, blank entries are skipped and add no delete line.
                 For i As Integer = 0 To fields_ids_del_.Length - 1
-                    ProgressBar.PerformStep()
-                    ProgressBar.Update()
-                    Application.DoEvents()
-                    err_lst.Add("شناسه " & fields_ids_del_(i) & " حذف شد ")
+                    If fields_ids_del_(i).Trim <> String.Empty Then
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
+                        Application.DoEvents()
+                        err_lst.Add("شناسه " & fields_ids_del_(i) & " حذف شد ")
+                    End If
                 Next
 
                 ' The bar is reset here, so its second pass covers only the move entries.
