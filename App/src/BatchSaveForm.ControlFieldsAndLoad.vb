@@ -58,6 +58,7 @@ Partial Public Class BatchSaveForm
             Else
                 ReportTab.PageVisible = False
                 Me.Close()
+                Exit Sub
             End If
             DateEditor.DateTime = Now
             TimeEditor.Time = Now
@@ -70,6 +71,7 @@ Partial Public Class BatchSaveForm
             Dim dr As SqlDataReader, dr1 As OleDbDataReader, rc As Integer
             If DataAccess.IsDirty Then
                 dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _currentFile, True)
+                Try
                 If dr.HasRows Then
                     rc = 0
                     Do While dr.Read
@@ -85,9 +87,13 @@ Partial Public Class BatchSaveForm
                     Call DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("32096627747b6c3b7d111f055d5d1a570f4042323c605a1b160c"), TranslationModule.Translate("022775602b"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     RunButton.Enabled = False : Exit Sub
                 End If
-                dr.Close() : dr = Nothing
+                Finally
+                    dr.Close()
+                End Try
+                dr = Nothing
             Else
                 dr1 = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _currentFile, True)
+                Try
                 If dr1.HasRows Then
                     rc = 0
                     Do While dr1.Read
@@ -103,7 +109,10 @@ Partial Public Class BatchSaveForm
                     Call DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("32096627747b6c3b7d111f055d5d1a570f4042323c605a1b160c"), TranslationModule.Translate("022775602b"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     RunButton.Enabled = False : Exit Sub
                 End If
-                dr1.Close() : dr1 = Nothing
+                Finally
+                    dr1.Close()
+                End Try
+                dr1 = Nothing
             End If
             _currentFile = "3b4439503060456f140201170f0b094b4609415c" & _launchArgument & "0c17011c0f504a050119015e041b415a0a08141c4b0c115c1e020d1b153008415711170d4a07060d5d4448523230001c515d534e431d14505710"
             rc = DataAccess2.ExecuteScalarInt(_currentFile)
