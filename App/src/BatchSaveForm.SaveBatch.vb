@@ -196,6 +196,7 @@ Partial Public NotInheritable Class BatchSaveForm
                             Else
 
                                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144350132)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                sqlTrans.Rollback()
                                 Return False
 
                             End If
@@ -224,8 +225,11 @@ Partial Public NotInheritable Class BatchSaveForm
 
                     End Try
                 Catch ex As System.Exception
+                    sqlTrans.Rollback()
                     XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
+                Finally
+                    sqlCon.Close()
                 End Try
 
             Else
@@ -409,6 +413,7 @@ Partial Public NotInheritable Class BatchSaveForm
                             Else
 
                                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144350132)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                sqlTrans.Rollback()
                                 Return False
                             End If
                         End If
@@ -447,8 +452,11 @@ Partial Public NotInheritable Class BatchSaveForm
 
                     End Try
                 Catch ex As System.Exception
+                    sqlTrans.Rollback()
                     XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
+                Finally
+                    sqlCon.Close()
                 End Try
 
 
