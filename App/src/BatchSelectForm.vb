@@ -62,7 +62,7 @@ Public NotInheritable Class BatchSelectForm
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 ' The cell value is an Object, so this comparison is resolved at run time against
@@ -179,12 +179,13 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
+            Me.Enabled = False
             Dim im As Integer
             For im = 0 To view.RowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
-                ' DoEvents lets the bar and wait form repaint on every row. It also lets other
-                ' handlers on this form run before the loop ends.
+                ' DoEvents lets the bar and wait form repaint on every row. The form is disabled
+                ' for the pass, so no other handler on it can start before the loop ends.
                 Application.DoEvents()
                 ' Rows at or below the entered value are selected, so an entry of 5 selects 5 and
                 ' clears 5.01.
@@ -199,6 +200,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            Me.Enabled = True
             grid.EndUpdate()
             ServiceRegistry.GetSlot67().isModified = False
             ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
