@@ -229,7 +229,9 @@ Partial Public NotInheritable Class BatchFilterForm
             End If
 
             ActionButton21.Enabled = True
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460567) & ex.Message.ToString, 10000)
+            ActionButton21.Enabled = True
         End Try
 
 
@@ -266,7 +268,9 @@ Partial Public NotInheritable Class BatchFilterForm
                 FormLauncher.OpenFilteredReport(Me, String.Empty, CallerVerifier.GetString2(-1143597382), DataAccess.ControlTypeName, True, False, True, False)
             End If
             ActionButton23.Enabled = True
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460567) & ex.Message.ToString, 10000)
+            ActionButton23.Enabled = True
         End Try
 
     End Sub
