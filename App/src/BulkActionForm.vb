@@ -143,9 +143,9 @@ Public NotInheritable Class BulkActionForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, "Nesne Görevlendirme") = False Then
-                ' Doubling the quotes keeps the whole list as one literal, so "'12','15'" becomes
-                ' "''12'',''15''".
-                Dim gorevFormu As New RecordEditorForm16("Görevler", String.Empty, String.Empty, "Servisler", True, True, True, Nothing, Nothing, "Where nesnesiparisid ='" & siparisids.ToString.Replace("'", "''") & "'")
+                ' Strips the prefix and quotes and lists each id as its own literal, so
+                ' "Sipariş:'12','15'" becomes "IN ('12','15')".
+                Dim gorevFormu As New RecordEditorForm16("Görevler", String.Empty, String.Empty, "Servisler", True, True, True, Nothing, Nothing, "Where nesnesiparisid IN ('" & String.Join("','", siparisids.Replace("Sipariş:", "").Replace("'", "").Split(New Char() {","c})) & "')")
                 Me.AddOwnedForm(gorevFormu)
                 gorevFormu.Show()
             End If
