@@ -214,6 +214,8 @@ Public NotInheritable Class BulkCalculatorForm
                                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144944382) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144944011) & AppHelper.NormalizeDecimalPoint(CStr(vuval)) & CallerVerifier.GetString2(-1144132016) & inv(i) & CallerVerifier.GetString2(-1144100262)
                             Else
                                 DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144944041), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                PrimaryCountEdit.EditValue += 1
+                                Continue For
                             End If
                             qsnmatch.Add(DataAccess.ControlTypeName)
                             SecondaryCountEdit.EditValue += 1
@@ -236,6 +238,8 @@ Public NotInheritable Class BulkCalculatorForm
                                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144944382) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144943688) & AppHelper.NormalizeDecimalPoint(CStr(vuval)) & CallerVerifier.GetString2(-1144132016) & inv(i) & CallerVerifier.GetString2(-1144100262)
                             Else
                                 DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144944041), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                PrimaryCountEdit.EditValue += 1
+                                Continue For
                             End If
                             qsnmatch.Add(DataAccess.ControlTypeName)
                             SecondaryCountEdit.EditValue += 1
@@ -266,6 +270,8 @@ Public NotInheritable Class BulkCalculatorForm
                                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144944382) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144944011) & AppHelper.NormalizeDecimalPoint(CStr(vuval)) & CallerVerifier.GetString2(-1144132016) & inv(i) & CallerVerifier.GetString2(-1144100262)
                             Else
                                 DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144944041), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                PrimaryCountEdit.EditValue += 1
+                                Continue For
                             End If
                             qsnmatch.Add(DataAccess.ControlTypeName)
                             SecondaryCountEdit.EditValue += 1
@@ -292,6 +298,8 @@ Public NotInheritable Class BulkCalculatorForm
                                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144944382) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144943688) & AppHelper.NormalizeDecimalPoint(CStr(vuval)) & CallerVerifier.GetString2(-1144132016) & inv(i) & CallerVerifier.GetString2(-1144100262)
                             Else
                                 DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144944041), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                PrimaryCountEdit.EditValue += 1
+                                Continue For
                             End If
                             qsnmatch.Add(DataAccess.ControlTypeName)
                             SecondaryCountEdit.EditValue += 1
@@ -494,6 +502,8 @@ Public NotInheritable Class BulkCalculatorForm
                             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144944382) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144943156) & AppHelper.NormalizeDecimalPoint(CStr(vuval)) & CallerVerifier.GetString2(-1144132016) & inv(i) & CallerVerifier.GetString2(-1144100262)
                         Else
                             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144944041), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            PrimaryCountEdit.EditValue += 1
+                            Continue For
                         End If
                         qsnmatch.Add(DataAccess.ControlTypeName)
                         SecondaryCountEdit.EditValue += 1
