@@ -122,18 +122,20 @@ Partial Public NotInheritable Class BulkDeleteForm
                 childForm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
     Private Sub OpenSummaryForm(sender As Object, e As EventArgs)
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144193212)) Then
-                Dim recordId As Integer = DataAccess2.ToIntOrDefault(RegionLookup.EditValue, -1)
+                Dim recordId As Integer = DataAccess2.ToIntOrDefault(CategoryLookup.EditValue, -1)
                 Dim childForm As New RecordGridForm44(CallerVerifier.GetString2(-1144101327), String.Empty, CStr(recordId), True, True, True, CategoryLookup)
                 MyBase.AddOwnedForm(childForm)
                 childForm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -150,6 +152,7 @@ Partial Public NotInheritable Class BulkDeleteForm
                 childForm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
