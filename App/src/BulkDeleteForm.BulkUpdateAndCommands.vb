@@ -121,7 +121,7 @@ Partial Public NotInheritable Class BulkDeleteForm
                 If Not cbTxt.Checked Then
                     If DescriptionText.Text.Length > 0 Or cb10.Checked Then spid.itemInfoDescription = DescriptionText.Text
                 Else
-                    spid.itemInfoDescription = CStr(Row.Item(CallerVerifier.GetString2(-1144123753)))
+                    spid.itemInfoDescription = AppHelper.ToStringOrEmpty(Row.Item(CallerVerifier.GetString2(-1144123753)))
                 End If
 
                 If SellerIdText.Text.Length > 0 Or cb10.Checked Then spid.sellerIdentifier = SellerIdText.Text
