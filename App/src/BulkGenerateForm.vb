@@ -223,7 +223,7 @@ Public Class BulkGenerateForm
                 If newW.Length > 0 Then newW &= " or "
                 newW += " SklNac.kod in (" & SecondaryCombo.EditValue & ")"
             End If
-            If newW.Length > 0 Then newW = " Where (" + newW
+            If newW.Length > 0 Then newW = "(" & newW & ")"
             DataAccess.ControlTypeName = "Getx " + newW
             PreviewButton.Text = TranslationModule.Translate("Выгрузить остатки") + " ->" + CStr(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)) + ")"
 
@@ -255,6 +255,7 @@ Public Class BulkGenerateForm
                     y2.Show()
                 End If
             Catch
+                Throw
             Finally
                 SplashScreenManager.CloseForm(False)
             End Try
