@@ -88,7 +88,7 @@ Public NotInheritable Class BulkInsertForm
                 Dim i As Integer = 0
                 Try
                     If DataAccess.IsDirty Then
-                        Dim conn_SQL As New SqlConnection(DataAccess.ConnectionString)
+                        Using conn_SQL As New SqlConnection(DataAccess.ConnectionString)
                         Dim cmd_SQL As New SqlCommand
                         Dim myTrans_SQL As SqlTransaction
 
@@ -188,13 +188,14 @@ Public NotInheritable Class BulkInsertForm
                                 ExportHelper.RefreshReportView()
                             End If
                         Catch ex As Exception
-                            myTrans_SQL.Rollback()
+                            If myTrans_SQL.Connection IsNot Nothing Then myTrans_SQL.Rollback()
                             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Finally
                         End Try
+                        End Using
                     Else
 
-                        Dim cno As New OleDbConnection(DataAccess2.ConnectionString)
+                        Using cno As New OleDbConnection(DataAccess2.ConnectionString)
                         Dim cmo As New OleDbCommand
                         Dim myTrans As OleDbTransaction
                         If cno.State = ConnectionState.Closed Then cno.Open()
@@ -296,10 +297,11 @@ Public NotInheritable Class BulkInsertForm
                             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142908980), DataGridView, Nothing, String.Empty, False)
                             GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144061025), 5000)
                         Catch ex As Exception
-                            myTrans.Rollback()
+                            If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
                             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Finally
                         End Try
+                        End Using
                     End If
 
                 Catch ex As Exception
@@ -345,7 +347,7 @@ Public NotInheritable Class BulkInsertForm
 
     Private Sub UpdateTotalLabel()
         Try
-            TotalLabel.Text = CallerVerifier.GetString2(-1142908683) & (CountPLOT * CountTRAY).ToString()
+            TotalLabel.Text = CallerVerifier.GetString2(-1142908683) & If(GridHelper.ValidateLookUpEdit(SecondLookUp, String.Empty, False, False), CountPLOT * CountTRAY, CountPLOT).ToString()
         Catch
         End Try
     End Sub
