@@ -51,11 +51,17 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
         ' True takes the SqlClient path with its own connection; otherwise the OleDb shared
         ' connection is used.
         If DataAccess.IsDirty = True Then
-            ' Disabled while running so a second click cannot start another batch; Finally turns
-            ' it back on whatever the outcome.
+            ' Disabled while running so a second click cannot start another batch; it is turned
+            ' back on whatever the outcome.
             ConfirmButton.Enabled = False
             Dim oConn = New SqlConnection(DataAccess.ConnectionString), cmd As New SqlCommand, i As Integer
-            If oConn.State = ConnectionState.Closed Then oConn.Open()
+            Try
+                If oConn.State = ConnectionState.Closed Then oConn.Open()
+            Catch ex As Exception
+                ConfirmButton.Enabled = True
+                XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("1207"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End Try
             ' All per-entry updates share this transaction, so they commit or roll back together.
             Dim myTrans As SqlTransaction = oConn.BeginTransaction
             cmd.Connection = oConn
@@ -64,13 +70,13 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 ' With an empty list nothing is updated, yet the commit and success message still
                 ' happen.
                 For i = 0 To warehouseCodes.Count - 1
-                    DataAccess.ControlTypeName = "update Thuoc set idkho =@idkho ,NgaySua =@NgaySua where ID_Thuoc=00000000-0000-0000-0000-000000000000 and idkho = @oldkho"
+                    DataAccess.ControlTypeName = "update Thuoc set idkho =@idkho ,NgaySua =@NgaySua where idkho = @oldkho"
                     cmd.CommandText = DataAccess.ControlTypeName
                     ' The same command is reused on every pass, so the previous pass's parameters
                     ' must be cleared first.
                     cmd.Parameters.Clear()
-                    cmd.Parameters.AddWithValue("@idkho", AppHelper.NormalizeDecimalPoint(warehouseCodes.Item(i).ToString))
-                    cmd.Parameters.AddWithValue("@NgaySua", PrimaryLookup.EditValue.ToString())
+                    cmd.Parameters.AddWithValue("@idkho", PrimaryLookup.EditValue.ToString())
+                    cmd.Parameters.AddWithValue("@NgaySua", Date.Now)
                     cmd.Parameters.AddWithValue("@oldkho", SecondaryLookup.EditValue.ToString())
                     cmd.ExecuteNonQuery()
                 Next
@@ -100,11 +106,11 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 For i = 0 To warehouseCodes.Count - 1
                     ' OleDb binds ? placeholders by position and ignores the names, so the
                     ' AddWithValue order must stay idkho, NgaySua, oldkho.
-                    DataAccess.ControlTypeName = "update Thuoc set idkho =? ,NgaySua =? where ID_Thuoc=00000000-0000-0000-0000-000000000000 and idkho = ?"
+                    DataAccess.ControlTypeName = "update Thuoc set idkho =? ,NgaySua =? where idkho = ?"
                     cmd.CommandText = DataAccess.ControlTypeName
                     cmd.Parameters.Clear()
-                    cmd.Parameters.AddWithValue("@idkho", AppHelper.NormalizeDecimalPoint(warehouseCodes.Item(i).ToString))
-                    cmd.Parameters.AddWithValue("@NgaySua", PrimaryLookup.EditValue.ToString())
+                    cmd.Parameters.AddWithValue("@idkho", PrimaryLookup.EditValue.ToString())
+                    cmd.Parameters.Add("@NgaySua", OleDbType.Date).Value = Date.Now
                     cmd.Parameters.AddWithValue("@oldkho", SecondaryLookup.EditValue.ToString())
                     cmd.ExecuteNonQuery()
                 Next
