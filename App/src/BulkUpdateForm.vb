@@ -64,8 +64,10 @@ Public NotInheritable Class BulkUpdateForm
             sqlcmd.Transaction = sqltrans
             Try
                 For i = 0 To aziende.Count - 1
-                    DataAccess.ControlTypeName = "update " & AppHelper.NormalizeDecimalPoint(aziende.Item(i).ToString) & " set codice_gruppo_web ='" & PrimaryLookup.EditValue.ToString & " set codice_gruppo_web ='" & SecondaryLookup.EditValue.ToString & "' where codice_azienda = "
+                    DataAccess.ControlTypeName = "update " & PrimaryLookup.EditValue.ToString & " set codice_gruppo_web ='" & SecondaryLookup.EditValue.ToString & "' where codice_azienda = @codice_azienda"
                     sqlcmd.CommandText = DataAccess.ControlTypeName
+                    sqlcmd.Parameters.Clear()
+                    sqlcmd.Parameters.AddWithValue("@codice_azienda", aziende.Item(i))
                     sqlcmd.ExecuteNonQuery()
                 Next
                 sqltrans.Commit()
@@ -92,8 +94,10 @@ Public NotInheritable Class BulkUpdateForm
             oldbcmd.Transaction = oldbtrans
             Try
                 For i = 0 To aziende.Count - 1
-                    DataAccess.ControlTypeName = "update " & AppHelper.NormalizeDecimalPoint(aziende.Item(i).ToString) & " set codice_gruppo_web ='" & PrimaryLookup.EditValue.ToString & " set codice_gruppo_web ='" & SecondaryLookup.EditValue.ToString & "' where codice_azienda = "
+                    DataAccess.ControlTypeName = "update " & PrimaryLookup.EditValue.ToString & " set codice_gruppo_web ='" & SecondaryLookup.EditValue.ToString & "' where codice_azienda = ?"
                     oldbcmd.CommandText = DataAccess.ControlTypeName
+                    oldbcmd.Parameters.Clear()
+                    oldbcmd.Parameters.AddWithValue("@codice_azienda", aziende.Item(i))
                     oldbcmd.ExecuteNonQuery()
                 Next
                 oldbtrans.Commit()
@@ -155,7 +159,7 @@ Public NotInheritable Class BulkUpdateForm
             sqlcmd.Connection = sqlconnection1
             sqlcmd.Transaction = sqltrans
             Try
-                DataAccess.ControlTypeName = "update " & LowerLookup.EditValue & " set codice_gruppo_web ='" & UpperLookup.EditValue
+                DataAccess.ControlTypeName = "update " & LowerLookup.EditValue & " set codice_gruppo_web ='" & UpperLookup.EditValue & "'"
                 sqlcmd.CommandText = DataAccess.ControlTypeName
                 sqlcmd.ExecuteNonQuery()
                 sqltrans.Commit()
@@ -181,7 +185,7 @@ Public NotInheritable Class BulkUpdateForm
             oldbcmd.Connection = oldbconnection1
             oldbcmd.Transaction = oldbtrans
             Try
-                DataAccess.ControlTypeName = "update " & LowerLookup.EditValue & " set codice_gruppo_web ='" & UpperLookup.EditValue
+                DataAccess.ControlTypeName = "update " & LowerLookup.EditValue & " set codice_gruppo_web ='" & UpperLookup.EditValue & "'"
                 oldbcmd.CommandText = DataAccess.ControlTypeName
                 oldbcmd.ExecuteNonQuery()
                 oldbtrans.Commit()
