@@ -230,7 +230,8 @@ Public NotInheritable Class ButtonPickerForm
             Dim f As DetailForm3 = New DetailForm3(TranslationModule.statPOCES_PAGE_NAME, "Отвори ....", True, True, True)
             AddOwnedForm(f)
             f.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Отвори: " + ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
