@@ -326,7 +326,7 @@ Public NotInheritable Class CallerIdForm
     Private Sub SearchCaller(ByVal phoneNumber As String)
         SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
         Dim sql As String
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim found As Boolean
         Dim index As Integer
         Dim noteIds As List(Of Integer)
@@ -347,7 +347,7 @@ Public NotInheritable Class CallerIdForm
             firstTable = DataAccess2.FillDataTable(sql, "Tablo")
             firstTable.PrimaryKey = New DataColumn() {firstTable.Columns("ID")}
             For Each row As DataRow In firstTable.Rows
-                found = HasEque(phoneNumber, CStr(row("Telefon")))
+                found = HasEque(phoneNumber, Convert.ToString(row("Telefon")))
                 If found Then recordIds.Add(CInt(row("ID")))
             Next
 
@@ -485,6 +485,7 @@ Public NotInheritable Class CallerIdForm
             SplashScreenManager.CloseForm(False)
             ShowErrorAlert(ex.Message.ToString, 10000)
         Finally
+            If reader IsNot Nothing Then reader.Close()
             SplashScreenManager.CloseForm(False)
             ' Shown in seconds rounded to three places, so 1.23456 s appears as "1.235".
             processtime = Now.Subtract(oidate)
@@ -522,18 +523,18 @@ Public NotInheritable Class CallerIdForm
                 chcTrueFalseShowBtn.Appearance.Font = New Font("Tahoma", nameFontSize)
             End If
             chcTrueFalseShowBtn.Appearance.TextOptions.WordWrap = WordWrap.Wrap
-            If foreColor.Length > 0 And foreColor <> "Otomatik" Then
+            If Not String.IsNullOrEmpty(foreColor) AndAlso foreColor <> "Otomatik" Then
                 chcTrueFalseShowBtn.Appearance.ForeColor = Color.FromName(foreColor)
             End If
-            If backColor.Length > 0 And backColor <> "Otomatik" Then
+            If Not String.IsNullOrEmpty(backColor) AndAlso backColor <> "Otomatik" Then
                 chcTrueFalseShowBtn.ButtonStyle = BorderStyles.HotFlat
                 chcTrueFalseShowBtn.Appearance.BackColor = Color.FromName(backColor)
             End If
-            If backColor2.Length > 0 And backColor2 <> "Otomatik" Then
+            If Not String.IsNullOrEmpty(backColor2) AndAlso backColor2 <> "Otomatik" Then
                 chcTrueFalseShowBtn.ButtonStyle = BorderStyles.HotFlat
                 chcTrueFalseShowBtn.Appearance.BackColor2 = Color.FromName(backColor2)
             End If
-            If btnImageFileName.Length > 0 And File.Exists(btnImageFileName) Then
+            If Not String.IsNullOrEmpty(btnImageFileName) AndAlso File.Exists(btnImageFileName) Then
                 ' Image.FromFile keeps the file locked while the image is alive.
                 chcTrueFalseShowBtn.Image = Image.FromFile(btnImageFileName)
                 ' The integer from the ImageLocation setting is cast directly to the DevExpress
@@ -741,7 +742,6 @@ Public NotInheritable Class CallerIdForm
             AlertInfo1 = ai
             ShowPendingAlert()
         Catch
-        Finally
             al.Dispose()
             al = Nothing
         End Try
@@ -764,6 +764,7 @@ Public NotInheritable Class CallerIdForm
                                                    MessageBoxIcon.Exclamation)
             Else
                 GetEntryPanel.Controls.Remove(cnt)
+                DisposeEntryButton(cnt)
             End If
         Catch ex As Exception
             ShowErrorAlert(ex.Message.ToString, 10000)
@@ -771,7 +772,27 @@ Public NotInheritable Class CallerIdForm
     End Sub
 
     Private Sub ClearAllButton_Click(sender As Object, e As EventArgs) Handles ClearAllButton.Click
+        Dim removed As New List(Of Control)
+        For Each c As Control In GetEntryPanel.Controls
+            removed.Add(c)
+        Next
         GetEntryPanel.Controls.Clear()
+        For Each c As Control In removed
+            DisposeEntryButton(c)
+        Next
+    End Sub
+
+    Private Shared Sub DisposeEntryButton(ByVal cnt As Control)
+        Dim btn As CheckButton = TryCast(cnt, CheckButton)
+        Dim img As Image = Nothing
+        Dim fnt As Font = Nothing
+        If btn IsNot Nothing Then
+            img = btn.Image
+            If btn.Appearance.Options.UseFont Then fnt = btn.Appearance.Font
+        End If
+        cnt.Dispose()
+        If img IsNot Nothing Then img.Dispose()
+        If fnt IsNot Nothing Then fnt.Dispose()
     End Sub
 
     Private Sub OpenMenuItem_Click(sender As Object, e As EventArgs) Handles GetOpenMenuItem.Click
