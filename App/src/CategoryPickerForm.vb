@@ -66,14 +66,14 @@ Public NotInheritable Class CategoryPickerForm
     End Sub
     Private Sub frmsksbindproduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Dim dr As SqlDataReader = Nothing
+        Dim r As OleDb.OleDbDataReader = Nothing
         Try
             Me.FlowLayoutPanel1.SuspendLayout()
 
             ' The same query text runs on either SqlClient or OleDb, so it must suit both; column
             ' 1 and column 0 are passed to AddCheckButton in that order.
             If DataAccess.IsDirty Then
-
-                Dim dr As SqlDataReader
 
                 dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, mysqltext, True)
 
@@ -93,9 +93,6 @@ Public NotInheritable Class CategoryPickerForm
 
 
             Else
-                Dim r As OleDb.OleDbDataReader
-
-
                 r = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, mysqltext, True)
 
                 If r.HasRows Then
@@ -120,6 +117,8 @@ Public NotInheritable Class CategoryPickerForm
         Finally
             ' Runs after a failed load too, so the count shows only the buttons added before the
             ' error.
+            If dr IsNot Nothing Then dr.Close()
+            If r IsNot Nothing Then r.Close()
             Me.FlowLayoutPanel1.ResumeLayout()
             Me.GroupBox1.Text = TranslationModule.Translate("المنتجات المتاحة") + ":" + Me.FlowLayoutPanel1.Controls.Count.ToString()
             If Not myopenbutton Is Nothing Then ProcessingState.SetCheckedByTag(Me.FlowLayoutPanel1, True, myopenbutton.Tag)
@@ -198,7 +197,7 @@ Public NotInheritable Class CategoryPickerForm
                 ' This branch requires a non-null opening button, and a non-null table must have
                 ' at least one row.
                 myopenbutton.Tag = (mybutton.Tag)
-                myopenbutton.Text = myfieldstr + "1558" + mybutton.Text + "1559"
+                myopenbutton.Text = myfieldstr + TranslationModule.Translate("1558") + mybutton.Text + TranslationModule.Translate("1559")
                 ' And evaluates both sides, so _fieldname must not be Nothing even when _mytable
                 ' is Nothing.
                 If myDatatable IsNot Nothing And myfieldstrDatatable.Length > 0 Then
