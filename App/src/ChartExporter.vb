@@ -137,11 +137,12 @@ Public NotInheritable Class ChartExporter
                 ' With usePrintingSystem, the chart is laid out as a landscape printable document
                 ' before the PDF is written. Otherwise the chart writes its own PDF.
                 If (usePrintingSystem And fileName.Length > 0) Then
-                    Dim link As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem)
-                    link.Component = chart
-                    link.Landscape = True
-                    link.CreateDocument(link.PrintingSystem)
-                    link.PrintingSystem.ExportToPdf(fileName)
+                    Using ps As New DevExpress.XtraPrinting.PrintingSystem, link As New DevExpress.XtraPrinting.PrintableComponentLink(ps)
+                        link.Component = chart
+                        link.Landscape = True
+                        link.CreateDocument(link.PrintingSystem)
+                        link.PrintingSystem.ExportToPdf(fileName)
+                    End Using
                 ElseIf fileName.Length > 0 Then
                     chart.ExportToPdf(fileName)
                 End If
@@ -165,9 +166,10 @@ Public NotInheritable Class ChartExporter
                 If fileName.Length > 0 Then chart.ExportToMht(fileName)
             End If
             ' Opens the saved file with whatever program Windows associates with its extension.
-            ' Any failure here or in the export is swallowed, and the caller is not told.
+            ' Any failure here or in the export is shown to the user in a message box.
             If fileName.Length > 0 Then System.Diagnostics.Process.Start(fileName)
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
         End Try
 
     End Sub
