@@ -19,13 +19,15 @@ Public NotInheritable Class ChartForm2
         SorguStr = sorgu
         Me.Text = title
         FlgMultiSeries = flgMulti
+        FormW = w
+        FormH = h
     End Sub
     Private Sub ChartForm2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
     End Sub
     Private Sub ChartForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            FormLauncher.RestoreFormBounds(Me, 1024, 728)
+            FormLauncher.RestoreFormBounds(Me, FormW, FormH)
             ChartExporter.FillExportFormatItems(DirectCast(categoryItem.Edit, RepositoryItemComboBox))
             ChartExporter.FillSeriesTypeItems(DirectCast(chartTypeItem.Edit, RepositoryItemComboBox))
             categoryItem.EditValue = DirectCast(categoryItem.Edit, RepositoryItemComboBox).Items(0)
@@ -41,6 +43,8 @@ Public NotInheritable Class ChartForm2
     End Sub
     Dim SorguStr As String
     Dim FlgMultiSeries As Boolean
+    Dim FormW As Integer
+    Dim FormH As Integer
     Private Sub CreateChart()
         SplashScreenManager.ShowForm(CType(Me, Form), GetType(WaitForm), True, True, False)
         Try
