@@ -23,7 +23,7 @@ Public Class CheckableTreeForm
         ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
         agen = _agen
         Me.Annee = _Annee
-        Me.Text = TranslationModule.Translate("Importation de facturation") & DataAccess2.ExecuteScalarString(" : " & agen.ToString)
+        Me.Text = TranslationModule.Translate("Importation de facturation") & " : " & agen.ToString
     End Sub
 
     Private Sub MyForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
@@ -77,29 +77,28 @@ Public Class CheckableTreeForm
         GridHelper.AddTreeListColumn(Tr_Sel, "NFact", "NFact", True, 11, 0, 0)
     End Sub
     Private Sub Getdata(ByVal tl As TreeList)
+        Dim xnc As SqlDataReader = Nothing
+        Dim era As OleDb.OleDbDataReader = Nothing
+
+        Dim dnc As SqlDataReader = Nothing
+        Dim dra As OleDb.OleDbDataReader = Nothing
         Try
             tl.BeginUnboundLoad()
             tl.RootValue = 0
-
-            Dim xnc As SqlDataReader
-            Dim era As OleDb.OleDbDataReader
-
-            Dim dnc As SqlDataReader
-            Dim dra As OleDb.OleDbDataReader
 
             Dim pnod As TreeListNode
             Dim n As TreeListNode = Nothing
 
             Dim ttb As String = "Le"
-            ' With IsDirty set, the group key is N°Agence instead of Le, yet the sort still uses
-            ' Le.
-            If DataAccess.IsDirty Then ttb = "N°Agence"
+            ' With IsDirty set, the group key is N°Agence instead of Le, and the sort uses the
+            ' same key.
+            If DataAccess.IsDirty Then ttb = "[N°Agence]"
 
             ' The Periode column is filtered with Annee, and the Annee column with
             ' DataAccess.ExportFolderName. agen and Annee are Integers, so only digits go into the
             ' text.
             DataAccess.ControlTypeName = "SELECT Distinct " & ttb & ",NFact,forme,Agence,Fichier From Chargement " &
-                    " Where Agence=" & agen.ToString & " AND Annee=" & DataAccess.ExportFolderName & " AND Periode=" & Annee.ToString & " Order By Le,Fichier,NFact "
+                    " Where Agence=" & agen.ToString & " AND Annee=" & DataAccess.ExportFolderName & " AND Periode=" & Annee.ToString & " Order By " & ttb & ",Fichier,NFact "
 
             If DataAccess.IsDirty Then
                 dnc = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
@@ -118,7 +117,7 @@ Public Class CheckableTreeForm
                             While xnc.Read
                                 ' The first four cells stay empty so group values show only on the
                                 ' parent. Image index 1 marks invoice rows, and parents use 0.
-                                tl.AppendNode(New Object() {String.Empty, String.Empty, String.Empty, String.Empty, xnc.Item(0), xnc.Item(1), xnc.Item(2), xnc.Item(3), xnc.Item(4), xnc.Item(5), xnc.Item(6), xnc.Item(7)}, pnod.Id, 1, 1, 1)
+                                tl.AppendNode(New Object() {String.Empty, String.Empty, String.Empty, String.Empty, xnc.Item(0), xnc.Item(1), xnc.Item(2), xnc.Item(3)}, pnod.Id, 1, 1, 1)
                             End While
                         End If
                         ' Each child reader is closed before the next group row is read, so no
@@ -138,12 +137,13 @@ Public Class CheckableTreeForm
 
                         ' In this branch, child rows match the parent through the Le column.
                         DataAccess.ControlTypeName = "SELECT NFact,forme,fichier,Agence From Chargement  Where Le='" & dra.Item(0).ToString.Replace("'", "''") & "'" &
+                             " AND Agence=" & agen.ToString & " AND Annee=" & DataAccess.ExportFolderName &
                              " Order By Fichier,NFact "
 
                         era = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                         If era.HasRows Then
                             While era.Read
-                                tl.AppendNode(New Object() {String.Empty, String.Empty, String.Empty, String.Empty, era.Item(0), era.Item(1), era.Item(2), era.Item(3), era.Item(4), era.Item(5), era.Item(6), era.Item(7)}, pnod.Id, 1, 1, 1)
+                                tl.AppendNode(New Object() {String.Empty, String.Empty, String.Empty, String.Empty, era.Item(0), era.Item(1), era.Item(2), era.Item(3)}, pnod.Id, 1, 1, 1)
                             End While
                         End If
                         era.Close()
@@ -152,9 +152,14 @@ Public Class CheckableTreeForm
                 dra.Close()
             End If
 
-            tl.EndUnboundLoad()
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Erreur de chargement des données" & ex.Message.ToString, 10000)
+        Finally
+            If xnc IsNot Nothing AndAlso Not xnc.IsClosed Then xnc.Close()
+            If dnc IsNot Nothing AndAlso Not dnc.IsClosed Then dnc.Close()
+            If era IsNot Nothing AndAlso Not era.IsClosed Then era.Close()
+            If dra IsNot Nothing AndAlso Not dra.IsClosed Then dra.Close()
+            tl.EndUnboundLoad()
         End Try
 
     End Sub
@@ -391,7 +396,7 @@ Public Class CheckableTreeForm
             Next
 
         Catch
-
+            Throw
         End Try
     End Sub
     Private Sub Tree_selected_values(ByVal v_Node As TreeListNode)
@@ -408,6 +413,7 @@ Public Class CheckableTreeForm
                 End If
             Next
         Catch
+            Throw
         End Try
     End Sub
     Private Sub My_Delete()
