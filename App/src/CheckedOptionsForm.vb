@@ -135,16 +135,16 @@ Public Class CheckedOptionsForm
                 sid &= Strings._22095 & ","
             End If
             If OptionCheck9.Checked Then
-                sid &= "1,"
+                sid &= "9,"
             End If
             If OptionCheck10.Checked Then
-                sid &= "2,"
+                sid &= "10,"
             End If
             If OptionCheck11.Checked Then
-                sid &= "5,"
+                sid &= "11,"
             End If
             If OptionCheck12.Checked Then
-                sid &= "4,"
+                sid &= "12,"
             End If
             ' Drops the last character of the joined text.
             If sid.Length > 0 Then
