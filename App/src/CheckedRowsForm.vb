@@ -95,6 +95,7 @@ Public NotInheritable Class CheckedRowsForm
                     System.Windows.Forms.MessageBoxButtons.OK,
                     System.Windows.Forms.MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             ' Each handler below ignores sender and e, so Nothing is passed. Calling them directly
@@ -398,12 +399,13 @@ Public NotInheritable Class CheckedRowsForm
             If aIDRuta.Length > 0 Then
                 ' The pipe-joined list becomes a REGEXP alternation; backslashes and single quotes
                 ' are doubled so the list stays inside the SQL string literal.
-                Dim sqlQuery As String = "SELECT * FROM `templates` WHERE 1=1 AND `IDReferencia` REGEXP '" & aIDRuta.Replace("\", "\\").Replace("'", "''") & "' group by `IDReferencia`;"
+                Dim sqlQuery As String = "SELECT * FROM `templates` WHERE 1=1 AND `IDReferencia` REGEXP '^(" & aIDRuta.Replace("\", "\\").Replace("'", "''") & ")$' group by `IDReferencia`;"
                 FormLauncher.OpenReportViewer(Me, String.Empty, TranslationModule.Translate("Categorías"), sqlQuery)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Debe seleccionar una categoría primero"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
