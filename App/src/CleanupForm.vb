@@ -169,7 +169,7 @@ Public Class CleanupForm
 
                 End If
                 ' Setting the key requires Depto values to be unique and non-null; otherwise it
-                ' throws into the silent Catch below.
+                ' throws into the Catch below, which alerts the user.
                 TablasDtoRelad.PrimaryKey = {TablasDtoRelad.Columns("Depto")}
                 'We have to check all Secciones like multipoint control
                 Dim TblRel = {"TicketDist", "CFDTicketDist", "CFDIPayDistInternet", "CFDIPayDistOutbound", "BillInbDist"} 'From CashierEstation or Dto
@@ -190,7 +190,8 @@ Public Class CleanupForm
             End If
 
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
