@@ -183,6 +183,7 @@ Public NotInheritable Class CodeEntryForm2
                             Catch ex As Exception
                                 troncz1.Rollback()
                                 XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                Exit Sub
                             Finally
                                 conn1.Close()
                                 conn1.Dispose()
@@ -207,6 +208,7 @@ Public NotInheritable Class CodeEntryForm2
                             Catch ex As Exception
                                 tronczromref.Rollback()
                                 XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                Exit Sub
                             Finally
                                 connromref.Close()
                                 connromref.Dispose()
@@ -269,9 +271,8 @@ Public NotInheritable Class CodeEntryForm2
             c.CommandText = CallerVerifier.GetString2(-1144354481)
             g = CInt(c.ExecuteScalar)
             bcasa = CStr(g)
-        Catch ex As Exception
-            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            bcasa = CallerVerifier.GetString2(-1144224437)
+        Catch
+            Throw
         End Try
         Return bcasa
     End Function
@@ -294,9 +295,8 @@ Public NotInheritable Class CodeEntryForm2
             c.CommandText = CallerVerifier.GetString2(-1144349263)
             g = CInt(c.ExecuteScalar)
             bcasa = CStr(g)
-        Catch ex As Exception
-            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            bcasa = CallerVerifier.GetString2(-1144224437)
+        Catch
+            Throw
         End Try
         Return bcasa
     End Function
@@ -474,7 +474,7 @@ Public NotInheritable Class CodeEntryForm2
                     txt = CStr(ItemGridView.GetRowCellValue(i, CallerVerifier.GetString2(-1142861129)))
                     Dim endMinDex As Integer = txt.IndexOf(CallerVerifier.GetString2(-1144066343))
                     If endMinDex > -1 Then
-                        txt = AppHelper.TruncateWithWarning(txt.Substring(0, endMinDex - 1), 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        txt = AppHelper.TruncateWithWarning(txt.Substring(0, endMinDex), 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     Else
                         txt = AppHelper.TruncateWithWarning(txt, 200, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     End If
