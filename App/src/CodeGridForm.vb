@@ -102,7 +102,7 @@ Public NotInheritable Class CodeGridForm
                     GridView.CloseEditor()
                     ' UpdateCurrentRow runs ValidateRow, and nothing is saved while the current
                     ' row is invalid.
-                    If GridView.UpdateCurrentRow() = True Then Call SaveRows(False)
+                    If GridView.UpdateCurrentRow() = True Then Call SaveRows(False) Else e.Cancel = True
 
                 ElseIf MsgButton = vbCancel Then
                     e.Cancel = True
@@ -146,6 +146,7 @@ Public NotInheritable Class CodeGridForm
                                     MessageBoxButtons.OK, MessageBoxIcon.Error)
                 stopFormClose = True
                 Me.Close()
+                Return
 
             End If
 
@@ -216,11 +217,12 @@ Public NotInheritable Class CodeGridForm
 
             ' Deletions still pending are forgotten because the reloaded rows replace the grid
             ' contents.
-            ListDaSegnare.Clear()
             Me.Grid.DataSource =
                 DataAccess2.FillDataTable(querySql, "Azienda")
+            ListDaSegnare.Clear()
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
