@@ -105,8 +105,8 @@ Partial Public NotInheritable Class CodeGridForm2
     ''' Counts the grid rows whose stored balance minus the row's quantity falls below zero.
     ''' </summary>
     Private Function CountNegativeRows() As Integer
-        ' If an exception occurs anywhere in the loop, the function returns 0, so no warning or
-        ' block follows.
+        ' If an exception occurs anywhere in the loop, it is passed on to the caller, which shows
+        ' it and blocks the save.
         Try
             Dim leksa As Integer = 0
             Dim cv_exist_s As Decimal
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class CodeGridForm2
             Next
             Return leksa
         Catch
-
+            Throw
         End Try
     End Function
 #End Region
