@@ -745,7 +745,8 @@ Partial Class AcknowledgementReport
         Me.AmountLabelB.StylePriority.UseBorders = False
         Me.AmountLabelB.StylePriority.UseFont = False
         Me.AmountLabelB.StylePriority.UseTextAlignment = False
-        XrSummary7.FormatString = "{0:dd-MMM-yyyy hh:mm:ss tt}"
+        XrSummary7.FormatString = "{0}"
+        XrSummary7.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary7.IgnoreNullValues = True
         XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.AmountLabelB.Summary = XrSummary7
