@@ -28,9 +28,10 @@ Partial Class AppointmentEditForm
 
     Private Sub SupplierListButton_Click(sender As Object, e As EventArgs)
         Try
-            Dim picker As New GridSelectionForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, SupplierLookup)
-            Me.AddOwnedForm(picker)
-            picker.ShowDialog()
+            Using picker As New GridSelectionForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, SupplierLookup)
+                Me.AddOwnedForm(picker)
+                picker.ShowDialog()
+            End Using
         Catch ex As Exception
 
         End Try
