@@ -164,4 +164,20 @@ Public Class FormJobsTests
         Assert.Contains(lines, Function(l) l.Contains("ART-001") AndAlso l.Contains("Blue vase") AndAlso l.Contains("Ceramics"))
         Assert.Contains(lines, Function(l) l.Contains("ART-002") AndAlso l.Contains("Red bowl") AndAlso l.Contains("Glass"))
     End Sub
+
+    <Fact>
+    Public Sub CryptoFormRunButtonRenamesTheClassInItsJavaFile()
+        ' The form's file button asks for a .java file, whose text holds braces; the run writes the
+        ' text back with only the name replaced.
+        Dim javaFile = _path & ".java"
+        File.WriteAllText(javaFile, "public class Old {" & vbLf & "    Old() { }" & vbLf & "}" & vbLf)
+        Using form As New CryptoForm()
+            Open(form)
+            form.FileTextBox.Text = javaFile
+            form.NameTextBox.Text = "Old"
+            form.KeyTextBox.Text = "Renamed"
+            AnsweringMessageBoxes(Sub() form.RunButton.PerformClick())
+        End Using
+        Assert.Equal("public class Renamed {" & vbLf & "    Renamed() { }" & vbLf & "}" & vbLf, File.ReadAllText(javaFile))
+    End Sub
 End Class
