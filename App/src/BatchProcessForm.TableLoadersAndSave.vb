@@ -349,6 +349,7 @@ Partial Public NotInheritable Class BatchProcessForm
                 gridForm.Show()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -360,6 +361,7 @@ Partial Public NotInheritable Class BatchProcessForm
                 gridForm.Show()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
