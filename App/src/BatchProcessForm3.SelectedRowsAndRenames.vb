@@ -306,7 +306,12 @@ Partial Public NotInheritable Class BatchProcessForm3
                             renamedCount += 1
                             My.Computer.FileSystem.RenameFile(filePath, newName)
                             Dim updateSql As String = CStr("" & newPath.Replace("'", "''") & "" & row("") & "')")
-                            DataAccess2.ExecuteNonQueryWithProgress(updateSql, String.Empty, 0, 30)
+                            Try
+                                DataAccess2.ExecuteNonQueryWithProgress(updateSql, String.Empty, 0, 30)
+                            Catch
+                                My.Computer.FileSystem.RenameFile(newPath, Path.GetFileName(filePath))
+                                Throw
+                            End Try
                             GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(""), filePath, newName), ReportGridView, Nothing, String.Empty, False)
                         End If
                     ElseIf row("").ToString.Length > 0 Then
