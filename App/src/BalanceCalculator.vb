@@ -85,7 +85,7 @@ Public NotInheritable Class BalanceCalculator
                 query = "select objname from tbl_obk where numi =" & objectId & ""
                 objectNames = DataAccess2.ReadStringList(query)
                 If workId > 0 Then
-                    query = "select objname,rs from tbl_obk where numi =" & workId & ""
+                    query = "select numi from tbl_cv where numi =" & workId & ""
                     workIds = DataAccess2.ReadStringList(query)
                     If workIds.Count = 0 Then
                         XtraMessageBox.Show(TranslationModule.Translate("thông tin công việc không thành công"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -206,7 +206,7 @@ Public NotInheritable Class BalanceCalculator
                             Dim targetRow As DataRow = table.Rows.Find(New Object() {row("obj"), row("cvn")})
                             If targetRow IsNot Nothing Then
                                 targetRow.BeginEdit()
-                                targetRow("slcn") = row("pricexr")
+                                targetRow("slcn") = row("pricexrn")
                                 targetRow.EndEdit()
                             End If
                         Next
