@@ -303,7 +303,8 @@ Public NotInheritable Class BalanceSummaryForm
                     fr.Show()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
