@@ -48,7 +48,8 @@ Partial Public NotInheritable Class BarGridForm
             Else
                 FormLauncher.ShowGridExportDialog(Me, iShopID, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -66,7 +67,8 @@ Partial Public NotInheritable Class BarGridForm
             Else
                 FormLauncher.ShowGridExportDialog(Me, iShopID, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -81,7 +83,8 @@ Partial Public NotInheritable Class BarGridForm
             Else
                 FormLauncher.ShowGridExportDialog(Me, iShopID, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -97,7 +100,8 @@ Partial Public NotInheritable Class BarGridForm
             Else
                 FormLauncher.ShowGridExportDialog(Me, iShopID, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -141,8 +145,8 @@ Partial Public NotInheritable Class BarGridForm
         Try
             Dim dr As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             FormLauncher.OpenEntityEdit(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -153,8 +157,8 @@ Partial Public NotInheritable Class BarGridForm
             FormLauncher.OpenEntityList(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
 
 
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -163,8 +167,8 @@ Partial Public NotInheritable Class BarGridForm
         Try
             Dim dr As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             FormLauncher.OpenEntityReport(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -173,8 +177,8 @@ Partial Public NotInheritable Class BarGridForm
         Try
             Dim dr As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             FormLauncher.OpenEntityForm(Me, CInt(dr(CallerVerifier.GetString2(-1144101327))))
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub ConfirmFocusedRowA(sender As Object, e As EventArgs)
@@ -210,7 +214,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostCreditNote(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -221,7 +226,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostAdjustmentDebit(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -246,7 +252,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostBulkTransferReverse(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -270,7 +277,8 @@ Partial Public NotInheritable Class BarGridForm
             ' The message text is built by appending the focused row's key value to a fixed
             ' prefix.
             FormLauncher.OpenDashboard(Me, CallerVerifier.GetString2(-1143385614) & dr(CallerVerifier.GetString2(-1144101327)), CallerVerifier.GetString2(-1143385662), String.Empty)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -332,7 +340,7 @@ Partial Public NotInheritable Class BarGridForm
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144049414)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Catch ex As Exception
-
+                GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             End Try
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -419,7 +427,7 @@ Partial Public NotInheritable Class BarGridForm
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144049414)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Catch ex As Exception
-
+                GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             End Try
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -434,7 +442,8 @@ Partial Public NotInheritable Class BarGridForm
             If PostingService.PostStockIn(CInt(dr(CallerVerifier.GetString2(-1144101327))), True, False) Then
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub DeleteSelectedRowsB(sender As Object, e As EventArgs)
