@@ -251,18 +251,21 @@ Public NotInheritable Class SftpTransferForm
                     LogList.Items.Insert(0, "Collecting data folders")
                     LogList.Refresh()
                     Dim LocalConnection As OleDbDataReader = DataAccess2.ExecuteReaderOnDatabase(DataAccess.ControlTypeName, MainMenuHelper.DatabaseName, "Select ConfigurationPath From config")
-                    If LocalConnection.HasRows Then
-                        Do While LocalConnection.Read()
-                            DataAccess.ControlTypeName = AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, LocalConnection("ConfigurationPath"))
-                            Dir_Root_SDS_Child = AppHelper.CombinePathSegments(ZipFile, LocalConnection("ConfigurationPath") & "_11")
-                            If IO.Directory.Exists(DataAccess.ControlTypeName) Then
-                                ArchiveService.ZipDirectoryContents(DataAccess.ControlTypeName, Dir_Root_SDS_Child, True)
-                                ZipFileExtensions.CreateEntryFromFile(zipArchive, Dir_Root_SDS_Child, Dir_Root_SDS_Child, CompressionLevel.Optimal)
-                            End If
-                        Loop
-                    End If
+                    Try
+                        If LocalConnection.HasRows Then
+                            Do While LocalConnection.Read()
+                                DataAccess.ControlTypeName = AppHelper.CombinePathSegments(MainMenuHelper.ServerAddress, LocalConnection("ConfigurationPath"))
+                                Dir_Root_SDS_Child = AppHelper.CombinePathSegments(ZipFile, LocalConnection("ConfigurationPath") & "_11")
+                                If IO.Directory.Exists(DataAccess.ControlTypeName) Then
+                                    ArchiveService.ZipDirectoryContents(DataAccess.ControlTypeName, Dir_Root_SDS_Child, True)
+                                    ZipFileExtensions.CreateEntryFromFile(zipArchive, Dir_Root_SDS_Child, Dir_Root_SDS_Child, CompressionLevel.Optimal)
+                                End If
+                            Loop
+                        End If
+                    Finally
+                        LocalConnection.Close()
+                    End Try
 
-                    LocalConnection.Close()
                     LogList.Items.Insert(0, "ZipFileExtensions จัดเตรียม database ชั่วคราว:")
                     LogList.Refresh()
                     ZipFileExtensions.CreateEntryFromFile(zipArchive, MainMenuHelper.DatabaseName, MainMenuHelper.DatabaseName, CompressionLevel.Optimal)
