@@ -236,11 +236,12 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub OpenRecordDetail(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            ' With no focused data row, this throws. The empty Catch means nothing opens.
+            ' With no focused data row, this throws. The Catch shows the error and nothing opens.
             Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.FocusedRowHandle)
             ' The first column of the row is taken as the record key passed to the child form.
             FormLauncher.OpenGridChildForm(CType(AppHost.AppHost.AppHost(), XtraForm), CInt(row(0)), grid_control_notepad_events, String.Empty, Nothing, False, Nothing, GridView_notepad_events)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -268,7 +269,7 @@ Partial Public NotInheritable Class BarGridForm
             ' and Cancel both leave the records untouched.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' Every selected row is posted by its key column. Errors stop the loop and are
-                ' swallowed, which also skips the reload.
+                ' shown, which also skips the reload.
                 For sd = 0 To GridView_notepad_events.SelectedRowsCount - 1
                     Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.GetSelectedRows()(sd))
                     PostingService.PostAsync(CInt(row(CallerVerifier.GetString2(-1144101327))), False, True)
@@ -277,12 +278,13 @@ Partial Public NotInheritable Class BarGridForm
                 ' and filters.
                 ReloadPreservingFilters(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Only Enter opens the record. Errors from opening are swallowed here as well.
+    ''' Only Enter opens the record. Errors from opening are shown by OpenRecordDetail.
     ''' </summary>
     Private Sub OpenRecordOnEnter(ByVal sender As Object, ByVal e As KeyEventArgs)
         Try
