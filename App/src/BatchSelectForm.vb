@@ -140,7 +140,7 @@ Public NotInheritable Class BatchSelectForm
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 ' Both bounds are inclusive. With Min 10 and Max 20, the values 10 and 20 are
@@ -181,7 +181,7 @@ Public NotInheritable Class BatchSelectForm
             grid.BeginUpdate()
             Me.Enabled = False
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 ' DoEvents lets the bar and wait form repaint on every row. The form is disabled
@@ -241,7 +241,7 @@ Public NotInheritable Class BatchSelectForm
                 valueField = ""
             End If
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 Application.DoEvents()
@@ -290,7 +290,7 @@ Public NotInheritable Class BatchSelectForm
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 Application.DoEvents()
@@ -367,7 +367,7 @@ Public NotInheritable Class BatchSelectForm
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 Application.DoEvents()
@@ -408,7 +408,7 @@ Public NotInheritable Class BatchSelectForm
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
-            For im = 0 To view.RowCount - 1
+            For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
                 ProgressBar.Update()
                 ' An empty service is always cleared, even if the lookup text is also empty.
