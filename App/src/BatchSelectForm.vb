@@ -234,6 +234,7 @@ Public NotInheritable Class BatchSelectForm
             PriceListTable.PrimaryKey = New DataColumn() {PriceListTable.Columns("")}
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
+            Me.Enabled = False
             ' SelectAllCheck decides which price-list field supplies each row's threshold.
             If SelectAllCheck.Checked = True Then
                 valueField = ""
@@ -261,6 +262,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            Me.Enabled = True
             grid.EndUpdate()
             ServiceRegistry.GetSlot67().isModified = False
             ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
@@ -289,6 +291,7 @@ Public NotInheritable Class BatchSelectForm
             flagTable.PrimaryKey = New DataColumn() {flagTable.Columns("")}
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
+            Me.Enabled = False
             Dim im As Integer
             For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
@@ -309,6 +312,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            Me.Enabled = True
             grid.EndUpdate()
             ServiceRegistry.GetSlot67().isModified = False
             ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
@@ -366,6 +370,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ServiceRegistry.GetSlot67().isModified = True
             grid.BeginUpdate()
+            Me.Enabled = False
             Dim im As Integer
             For im = 0 To view.DataRowCount - 1
                 Me.ProgressBar.PerformStep()
@@ -384,6 +389,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            Me.Enabled = True
             grid.EndUpdate()
             ServiceRegistry.GetSlot67().isModified = False
             ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
