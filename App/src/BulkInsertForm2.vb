@@ -154,7 +154,13 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
         If DataAccess.IsDirty = True Then
             RunButton.Enabled = False
             Dim oConn = New SqlConnection(DataAccess.ConnectionString), cmd As New SqlCommand
-            If oConn.State = ConnectionState.Closed Then oConn.Open()
+            Try
+                If oConn.State = ConnectionState.Closed Then oConn.Open()
+            Catch ex As Exception
+                RunButton.Enabled = True
+                XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("1207"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End Try
             Dim myTrans As SqlTransaction = oConn.BeginTransaction
             cmd.Connection = oConn
             cmd.Transaction = myTrans
