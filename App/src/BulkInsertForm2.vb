@@ -86,7 +86,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 ' Rolls back every update made in earlier passes, not just the failing one.
-                myTrans.Rollback()
+                If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("1207"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 ConfirmButton.Enabled = True
@@ -118,7 +118,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
-                myTrans.Rollback()
+                If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("1207"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 ConfirmButton.Enabled = True
@@ -178,7 +178,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
-                myTrans.Rollback()
+                If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("1207"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 RunButton.Enabled = True
@@ -205,7 +205,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 ServiceRegistry.GetSlot51().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
-                myTrans.Rollback()
+                If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("1207"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 RunButton.Enabled = True
