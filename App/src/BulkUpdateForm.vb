@@ -74,7 +74,7 @@ Public NotInheritable Class BulkUpdateForm
                 Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
-                sqltrans.Rollback()
+                If sqltrans.Connection IsNot Nothing Then sqltrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 InsertButton.Enabled = True
@@ -104,7 +104,7 @@ Public NotInheritable Class BulkUpdateForm
                 Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
-                oldbtrans.Rollback()
+                If oldbtrans.Connection IsNot Nothing Then oldbtrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 InsertButton.Enabled = True
@@ -166,7 +166,7 @@ Public NotInheritable Class BulkUpdateForm
                 Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
-                sqltrans.Rollback()
+                If sqltrans.Connection IsNot Nothing Then sqltrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 ApplyButton.Enabled = True
@@ -192,7 +192,7 @@ Public NotInheritable Class BulkUpdateForm
                 Call ServiceRegistry.GetSlot50().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
-                oldbtrans.Rollback()
+                If oldbtrans.Connection IsNot Nothing Then oldbtrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 ApplyButton.Enabled = True
