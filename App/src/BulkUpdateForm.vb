@@ -54,9 +54,15 @@ Public NotInheritable Class BulkUpdateForm
         If DataAccess.IsDirty Then
             Dim sqlconnection1 As New SqlConnection(DataAccess.ConnectionString)
             Dim sqlcmd As New SqlCommand
-            If sqlconnection1.State = ConnectionState.Closed Then
-                sqlconnection1.Open()
-            End If
+            Try
+                If sqlconnection1.State = ConnectionState.Closed Then
+                    sqlconnection1.Open()
+                End If
+            Catch ex As Exception
+                InsertButton.Enabled = True
+                XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End Try
             Dim sqltrans As SqlTransaction
             sqltrans = sqlconnection1.BeginTransaction
 
@@ -150,9 +156,15 @@ Public NotInheritable Class BulkUpdateForm
         If DataAccess.IsDirty Then
             Dim sqlconnection1 As New SqlConnection(DataAccess.ConnectionString)
             Dim sqlcmd As New SqlCommand
-            If sqlconnection1.State = ConnectionState.Closed Then
-                sqlconnection1.Open()
-            End If
+            Try
+                If sqlconnection1.State = ConnectionState.Closed Then
+                    sqlconnection1.Open()
+                End If
+            Catch ex As Exception
+                ApplyButton.Enabled = True
+                XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End Try
             Dim sqltrans As SqlTransaction
             sqltrans = sqlconnection1.BeginTransaction
 
