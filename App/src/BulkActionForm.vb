@@ -78,8 +78,7 @@ Public NotInheritable Class BulkActionForm
     Private Sub OpenDialogButton_Click(sender As Object, e As EventArgs) Handles OpenDialogButton.Click
 
         Try
-            ' The Finally block always closes the splash, and errors here are dropped without a
-            ' message.
+            ' The Finally block always closes the splash.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, "Nesne Görevlendirme") = False Then
                 Dim gorevFormu As New RecordEditorForm16("Görevler", String.Empty, String.Empty, "Servisler", True, True, True, Nothing, Nothing, String.Empty)
@@ -87,7 +86,7 @@ Public NotInheritable Class BulkActionForm
                 gorevFormu.Show()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
 
@@ -150,7 +149,7 @@ Public NotInheritable Class BulkActionForm
                 gorevFormu.Show()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
 
@@ -169,7 +168,7 @@ Public NotInheritable Class BulkActionForm
                 aktarmaFormu.Show()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
