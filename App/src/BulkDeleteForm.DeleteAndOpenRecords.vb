@@ -22,7 +22,8 @@ Partial Public NotInheritable Class BulkDeleteForm
             Dim frm As New RecordEditorForm22(CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144208237)), String.Empty, id, True, True, True, RecordLookup, Nothing, Nothing)
             AddOwnedForm(frm)
             frm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -129,7 +130,8 @@ Partial Public NotInheritable Class BulkDeleteForm
             Dim frm As New GridEditorForm8(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, PageLookup, Nothing)
             AddOwnedForm(frm)
             frm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -140,7 +142,8 @@ Partial Public NotInheritable Class BulkDeleteForm
             Dim frm As New RecordEditorForm3(CallerVerifier.GetString2(-1144101327), String.Empty, String.Empty, id, True, True, True, ListLookup, Nothing)
             AddOwnedForm(frm)
             frm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
