@@ -119,22 +119,22 @@ Public NotInheritable Class BatchEditForm
     End Sub
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         If SuffixTextBox.EditValue = 0 Then
-            updateSql = "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" + If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + " ", String.Empty) + "'  where ayas='" + SqlLiteral(dest) + "'"
+            updateSql = "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" + If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + " ", String.Empty) + "'  where ayas in (" + DestInList() + ")"
         ElseIf DataAccess.IsDirty Then
             updateSql =
                 "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" &
-                If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + "+" & SqlLiteral(SuffixTextBox.EditValue) & " ", String.Empty) & "'  where ayas='" &
-                SqlLiteral(dest) & "'"
+                If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + "+" & SqlLiteral(SuffixTextBox.EditValue) & " ", String.Empty) & "'  where ayas in (" &
+                DestInList() & ")"
         Else
             updateSql = "update www_sanal_magaza_urun set aci='" + AppHelper.EscapeQuotes(NameTextBox.Text) + "',ayaz='" &
                     If(AppendCheckBox.Checked, DataAccess.DefaultBackgroundPath + "-" & SqlLiteral(SuffixTextBox.EditValue) & " ", String.Empty) &
-                    "'  where ayas='" & SqlLiteral(dest) & "'"
+                    "'  where ayas in (" & DestInList() & ")"
         End If
 
         ApplyUpdate(updateSql)
     End Sub
     Private Sub ConfirmButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
-        updateSql = "update www_sanal_magaza_urun set ayaz=" & IIf(ConfirmCheckBox.Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & "'  where ayas='" & SqlLiteral(dest) & "'"
+        updateSql = "update www_sanal_magaza_urun set ayaz='" & IIf(ConfirmCheckBox.Checked, DataAccess.ExportFolderName, DataAccess.FalseText) & "'  where ayas in (" & DestInList() & ")"
         ApplyUpdate(updateSql)
     End Sub
     Private Shared Function SqlLiteral(ByVal value As Object) As String
