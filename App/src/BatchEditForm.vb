@@ -42,6 +42,7 @@ Public NotInheritable Class BatchEditForm
                 Frm_listeal.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub FourthEditButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthEditButton.Click
@@ -58,6 +59,7 @@ Public NotInheritable Class BatchEditForm
                 Frm_listeal.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub SecondOpenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondOpenButton.Click
@@ -69,6 +71,7 @@ Public NotInheritable Class BatchEditForm
                 Frm_listeal.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub ApplyThirdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyThirdButton.Click
