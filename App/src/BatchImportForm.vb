@@ -535,6 +535,7 @@ Public Class BatchImportForm
 
                         cmd.CommandText = CallerVerifier.GetString2(-1144202308)
                         Me.documentKey = cmd.ExecuteScalar()
+                        Me.SecondaryProgressBar.EditValue = 0
                         If Me.documentKey > 0 Then
                             createdKeys.Add(Me.documentKey)
                             For w As Integer = 0 To Me.destinationItems.Length - 1
