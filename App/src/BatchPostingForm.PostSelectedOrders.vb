@@ -1402,7 +1402,7 @@ Partial Public NotInheritable Class BatchPostingForm
                             grossUnitPrice = unitPrice + unitPrice * taxRate / 100
                             itemSql += CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(grossUnitPrice)
 
-                            netAmount = unitPrice
+                            netAmount = unitPrice * CDec(itemRow(CallerVerifier.GetString2(-1144123356)))
                             discount = 0D
 
                             baseAmount = Math.Round(netAmount - discount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
