@@ -384,16 +384,19 @@ Partial Public NotInheritable Class BatchPostingForm
                     If partnerId = 0 Then
                         If Not IsDate(EndDate.EditValue) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            sqlTransaction.Rollback()
                             Return
                         End If
 
                         If Not GridHelper.ValidateLookUpEdit(LevelChoice, String.Empty, False, False) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            sqlTransaction.Rollback()
                             Return
                         End If
 
                         If Not GridHelper.ValidateLookUpEdit(ModeChoice, String.Empty, False, False) Then
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            sqlTransaction.Rollback()
                             Return
                         End If
 
@@ -880,16 +883,19 @@ Partial Public NotInheritable Class BatchPostingForm
 
                 If Not IsDate(EndDate.EditValue) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    oleTransaction.Rollback()
                     Return
                 End If
 
                 If Not GridHelper.ValidateLookUpEdit(LevelChoice, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    oleTransaction.Rollback()
                     Return
                 End If
 
                 If Not GridHelper.ValidateLookUpEdit(ModeChoice, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    oleTransaction.Rollback()
                     Return
                 End If
 
@@ -1083,16 +1089,19 @@ Partial Public NotInheritable Class BatchPostingForm
                 If partnerId = 0 Then
                     If Not IsDate(EndDate.EditValue) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119735)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        oleTransaction.Rollback()
                         Return
                     End If
 
                     If Not GridHelper.ValidateLookUpEdit(LevelChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119836)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        oleTransaction.Rollback()
                         Return
                     End If
 
                     If Not GridHelper.ValidateLookUpEdit(ModeChoice, String.Empty, False, False) Then
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143119423)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        oleTransaction.Rollback()
                         Return
                     End If
 
