@@ -1503,11 +1503,13 @@ Partial Public NotInheritable Class BatchPostingForm
 
         Next
 
+        Dim committed As Boolean = False
         Try
 
             If _selectedIds.Count > 0 Then
 
                 oleTransaction.Commit()
+                committed = True
 
                 _postedIdsText = GridHelper.JoinIntegerList(_selectedIds, CallerVerifier.GetString2(-1144066343), True)
 
@@ -1536,7 +1538,7 @@ Partial Public NotInheritable Class BatchPostingForm
 
             Return
         Catch ex As Exception
-            oleTransaction.Rollback()
+            If Not committed Then oleTransaction.Rollback()
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         Finally
