@@ -485,7 +485,7 @@ Partial Class BatchProcessForm
                                 lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(unitPrice)
                                 priceWithVat = unitPrice + unitPrice * vatRate / 100
                                 lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(priceWithVat)
-                                baseValue = unitPrice
+                                baseValue = unitPrice * CDec(itemRow(CallerVerifier.GetString2(-1144123356)))
                                 discount = 0
                                 netValue = Math.Round(baseValue - discount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
                                 vatValue = Math.Round(netValue * (vatRate / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
@@ -1068,7 +1068,7 @@ Partial Class BatchProcessForm
                                 lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(unitPrice)
                                 priceWithVat = unitPrice + unitPrice * vatRate / 100
                                 lineSql &= CallerVerifier.GetString2(-1144066343) & AppHelper.NormalizeDecimalPoint(priceWithVat)
-                                baseValue = unitPrice
+                                baseValue = unitPrice * CDec(itemRow(CallerVerifier.GetString2(-1144123356)))
                                 discount = 0
                                 netValue = Math.Round(baseValue - discount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
                                 vatValue = Math.Round(netValue * (vatRate / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
