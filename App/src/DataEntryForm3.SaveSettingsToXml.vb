@@ -187,18 +187,6 @@ Partial Public Class DataEntryForm3
 				Catch ex As Exception
 				End Try
 				Try
-					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563654))
-					xlWT.WriteString(NeoTelef1.EditValue)
-					xlWT.WriteEndElement()
-				Catch ex As Exception
-				End Try
-				Try
-					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563814))
-					xlWT.WriteString(AddressBox.EditValue)
-					xlWT.WriteEndElement()
-				Catch ex As Exception
-				End Try
-				Try
 					xlWT.WriteStartElement(CallerVerifier.GetString2(-1143563625))
 					xlWT.WriteString(NeoTelef3.EditValue)
 					xlWT.WriteEndElement()
