@@ -61,6 +61,20 @@ Public Class FormJobsTests
         End Using
     End Sub
 
+    ''' <summary>Presses Yes on each message box that asks, and closes the others, while work runs.</summary>
+    Private Shared Sub AnsweringYes(work As Action)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           Dim yes = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", String.Empty) = "Yes")
+                                           If yes IsNot Nothing Then yes.PerformClick() Else box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            work()
+        End Using
+    End Sub
+
     Private Shared Function BarButton(parent As Control, caption As String) As ToolStripItem
         For Each strip In parent.Controls.OfType(Of ToolStrip)()
             Dim item = strip.Items.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Text = caption)
@@ -203,5 +217,42 @@ Public Class FormJobsTests
             ServiceRegistry.GetSlot51().Dispose()
             ServiceRegistry.SetSlot51(Nothing)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub BatchEditFormAppliesTheChosenFirmToEverySelectedProduct()
+        Run("CREATE TABLE stok_urun (ayas TEXT, ieo TEXT)",
+            "INSERT INTO stok_urun VALUES ('1', NULL)",
+            "INSERT INTO stok_urun VALUES ('2', NULL)",
+            "INSERT INTO stok_urun VALUES ('3', NULL)")
+        ' Opened for two products, their ids joined with commas as the form splits them.
+        Using form As New BatchEditForm("1,2")
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The firm lookup's list query is made of hidden strings, so the test gives it its list
+            ' and picks firm 7, as the user picks one.
+            Dim firms As New DataTable
+            firms.Columns.Add("ID", GetType(Integer))
+            firms.Columns.Add("Isim", GetType(String))
+            firms.Rows.Add(7, "Acme")
+            form.FifthLookup.Properties.DataSource = firms
+            form.FifthLookup.EditValue = 7
+            AnsweringYes(Sub() form.FifthApplyButton.PerformClick())
+        End Using
+        Assert.Equal("7", DataAccess2.ExecuteScalarString("SELECT ieo FROM stok_urun WHERE ayas = '1'"))
+        Assert.Equal("7", DataAccess2.ExecuteScalarString("SELECT ieo FROM stok_urun WHERE ayas = '2'"))
+        Assert.Equal(0, DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM stok_urun WHERE ayas = '3' AND ieo IS NOT NULL"))
+    End Sub
+
+    <Fact>
+    Public Sub BatchEditFormSaveWritesTheNameOfTheProduct()
+        Run("CREATE TABLE www_sanal_magaza_urun (ayas TEXT, aci TEXT, ayaz TEXT)",
+            "INSERT INTO www_sanal_magaza_urun VALUES ('5', 'old name', NULL)")
+        Using form As New BatchEditForm("5")
+            AnsweringMessageBoxes(Sub() Open(form))
+            form.NameTextBox.Text = "Blue vase"
+            form.SuffixTextBox.EditValue = "0"
+            AnsweringYes(Sub() form.SaveButton.PerformClick())
+        End Using
+        Assert.Equal("Blue vase", DataAccess2.ExecuteScalarString("SELECT aci FROM www_sanal_magaza_urun WHERE ayas = '5'"))
     End Sub
 End Class
