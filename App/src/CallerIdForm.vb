@@ -358,7 +358,7 @@ Public NotInheritable Class CallerIdForm
             secondTable = DataAccess2.FillDataTable(sql, "Tablo")
             secondTable.PrimaryKey = New DataColumn() {secondTable.Columns("ID")}
             For Each row As DataRow In secondTable.Rows
-                found = HasEque(phoneNumber, CStr(row("CepTelefonu")))
+                found = HasEque(phoneNumber, Convert.ToString(row("CepTelefonu")))
                 If found Then recordIds.Add(CInt(row("CariID")))
             Next
             Try
@@ -371,7 +371,7 @@ Public NotInheritable Class CallerIdForm
             thirdTable = DataAccess2.FillDataTable(sql, "Tablo")
             thirdTable.PrimaryKey = New DataColumn() {thirdTable.Columns("ID")}
             For Each row As DataRow In thirdTable.Rows
-                found = HasEque(phoneNumber, CStr(row("Telefon")))
+                found = HasEque(phoneNumber, Convert.ToString(row("Telefon")))
                 If found Then contactIds.Add(CInt(row("ID")))
             Next
 
@@ -379,7 +379,7 @@ Public NotInheritable Class CallerIdForm
             fourthTable = DataAccess2.FillDataTable(sql, "Tablo")
             fourthTable.PrimaryKey = New DataColumn() {fourthTable.Columns("ID")}
             For Each row As DataRow In fourthTable.Rows
-                found = HasEque(phoneNumber, CStr(row("CepTelefonu")))
+                found = HasEque(phoneNumber, Convert.ToString(row("CepTelefonu")))
                 If found Then contactIds.Add(CInt(row("KisiID")))
             Next
             Try
@@ -392,7 +392,7 @@ Public NotInheritable Class CallerIdForm
             noteTable = DataAccess2.FillDataTable(sql, "Tablo")
             noteTable.PrimaryKey = New DataColumn() {noteTable.Columns("ID")}
             For Each row As DataRow In noteTable.Rows
-                found = HasEque(phoneNumber, CStr(row("NotNumara")))
+                found = HasEque(phoneNumber, Convert.ToString(row("NotNumara")))
                 If found Then
                     noteIds.Add(CInt(row("ID")))
                     noteTitles.Add(CStr(row("NotBaslik")))
