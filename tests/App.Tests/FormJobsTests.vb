@@ -255,4 +255,29 @@ Public Class FormJobsTests
         End Using
         Assert.Equal("Blue vase", DataAccess2.ExecuteScalarString("SELECT aci FROM www_sanal_magaza_urun WHERE ayas = '5'"))
     End Sub
+
+    <Fact>
+    Public Sub CheckableTreeFormListsUnderEachRowTheInvoicesOfItsDate()
+        Run("CREATE TABLE Chargement (Le TEXT, NFact TEXT, forme TEXT, Agence INTEGER, Fichier TEXT, Annee INTEGER, Periode INTEGER)",
+            "INSERT INTO Chargement VALUES ('2024-03-01', 'F-1', 'A', 7, 'f1.xml', 2024, 3)",
+            "INSERT INTO Chargement VALUES ('2024-03-01', 'F-2', 'A', 7, 'f2.xml', 2024, 3)",
+            "INSERT INTO Chargement VALUES ('2024-03-02', 'F-3', 'B', 7, 'f3.xml', 2024, 3)")
+        Dim savedYear = DataAccess.ExportFolderName
+        DataAccess.ExportFolderName = "2024"
+        Try
+            ' As RecordEditForm2 opens it: agency 7, period 3.
+            Dim form As CheckableTreeForm = Nothing
+            AnsweringMessageBoxes(Sub()
+                                      form = New CheckableTreeForm(7, 3)
+                                      Open(form)
+                                  End Sub)
+            Using form
+                Dim dates = form.Tr_Sel.Nodes.Cast(Of DevExpress.XtraTreeList.Nodes.TreeListNode)().ToList()
+                Assert.Equal(3, dates.Count)
+                Assert.Equal({2, 2, 1}, dates.Select(Function(n) n.Nodes.Count).ToArray())
+            End Using
+        Finally
+            DataAccess.ExportFolderName = savedYear
+        End Try
+    End Sub
 End Class
