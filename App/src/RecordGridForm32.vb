@@ -69,13 +69,13 @@ Public Class RecordGridForm32
         Try
             If GridHelper.HasPendingChangesOrDeletions(GridView, deletedRows) Then
                 ' Cancel is the default button, so pressing Enter keeps the window open.
-                Dim result = XtraMessageBox.Show(TranslationModule.Translate("Data is changed, save changes ?" & ControlChars.NewLine & "Click:" & ControlChars.NewLine & " - Yes to save changes and close" & ControlChars.NewLine & " - No to exit without saving changes" & ControlChars.NewLine & " - Cancel to return to window"), TranslationModule.Translate("confirmation"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                Dim result = XtraMessageBox.Show(TranslationModule.Translate("Data is changed, save changes ?" & ControlChars.NewLine & "Click:" & ControlChars.NewLine & " - Yes to save changes and close" & ControlChars.NewLine & " - No to exit without saving changes" & ControlChars.NewLine & " - Cancel to return to window"), TranslationModule.Translate("confirmation"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button3)
                 If result = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' refresh is False because the window is closing. UpdateCurrentRow runs
-                    ' ValidateRow, so an invalid current row is not saved and the form still
-                    ' closes.
-                    If GridView.UpdateCurrentRow() Then SaveChanges(False, True)
+                    ' ValidateRow, so an invalid current row is not saved and the close is
+                    ' cancelled.
+                    If GridView.UpdateCurrentRow() Then SaveChanges(False, True) Else e.Cancel = True
 
                 ElseIf result = Windows.Forms.DialogResult.Cancel Then
                     ' Only Cancel stops the close. No closes and discards the changes.
@@ -150,6 +150,7 @@ Public Class RecordGridForm32
             If rowRtp.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("No fields specified, Program will be closed now."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("flag", "Flag", rowRtp)
@@ -222,12 +223,16 @@ Public Class RecordGridForm32
         Try
 
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' Pending deletions refer to the replaced data, so they are dropped on every reload.
+            ' Pending deletions refer to the replaced data, so they are dropped on every successful
+            ' reload. A failed fill gives Nothing, and the grid keeps its rows and their deletions.
+            Dim table As DataTable = DataAccess2.FillDataTable(queryTable, "Table")
+            If table Is Nothing Then Exit Sub
+            GridControl.DataSource = table
             deletedRows.Clear()
-            GridControl.DataSource = DataAccess2.FillDataTable(queryTable, "Table")
 
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Failed to load data. " & ex.Message.ToString, 10000)
         Finally
             ' Closed in Finally so a failed load never leaves the wait form open.
             SplashScreenManager.CloseForm(False)
@@ -346,7 +351,7 @@ Public Class RecordGridForm32
         Try
             ' Only the four input columns trigger a recalculation. hargaQty and hargaQtyDiskon are
             ' not in this list, so writing them does not call this handler again.
-            If e.Column.Name = "ina" Or e.Column.Name = "jumlah" Or e.Column.Name = "hargaPerPcs" Or e.Column.Name = "nominalDiskon_percent" Then
+            If e.Column.FieldName = "ina" Or e.Column.FieldName = "jumlah" Or e.Column.FieldName = "hargaPerPcs" Or e.Column.FieldName = "nominalDiskon_percent" Then
                 calculateDiskonNew(e.RowHandle)
             End If
 
@@ -367,10 +372,10 @@ Public Class RecordGridForm32
             Dim Diskon As Decimal = CDec(GridView.GetRowCellValue(rk, GridView.Columns.ColumnByFieldName("nominalDiskon_percent")))
 
             ' Worked example: hargaPerPcs 10000, ina 1000, jumlah 3, percent 10 gives hargaQty 3 ×
-            ' 9000 = 27000 and hargaQtyDiskon 27000 + 2700 = 29700. The percentage is added to
+            ' 9000 = 27000 and hargaQtyDiskon 27000 - 2700 = 24300. The percentage is subtracted from
             ' hargaQty, and each result is rounded to 2 decimals.
             Dim TotalJualTanpaDisc As Decimal = Math.Round((pcs * (amountVat)), 2)
-            Dim FGhjPjlTanpaDiskon As Decimal = Math.Round(TotalJualTanpaDisc + (TotalJualTanpaDisc * Diskon / 100), 2)
+            Dim FGhjPjlTanpaDiskon As Decimal = Math.Round(TotalJualTanpaDisc - (TotalJualTanpaDisc * Diskon / 100), 2)
             GridView.SetRowCellValue(rk, GridView.Columns("hargaQty"), TotalJualTanpaDisc)
             GridView.SetRowCellValue(rk, GridView.Columns("hargaQtyDiskon"), FGhjPjlTanpaDiskon)
 
