@@ -95,6 +95,7 @@ Public NotInheritable Class RecordGridForm33
                         Exit Sub
                     End If
                     SaveButton_ItemClick(Nothing, Nothing)
+                    If isModified Then e.Cancel = True
                 ElseIf dr = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -122,6 +123,7 @@ Public NotInheritable Class RecordGridForm33
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 skipClosingPrompt = True
                 Close()
+                Exit Sub
             End If
             keyColumn = CallerVerifier.GetString2(-1144101327)
             formControls = GridHelper.CollectFormControls(Me, tableInfo)
@@ -259,7 +261,7 @@ Public NotInheritable Class RecordGridForm33
     End Sub
     Private Sub SetMenuVisibility()
         Try
-            DeleteRecordButton.Visibility = CType(CInt(Not isNewRecord), BarItemVisibility)
+            DeleteRecordButton.Visibility = If(isNewRecord, BarItemVisibility.Never, BarItemVisibility.Always)
             BottomBar.Visible = Not isNewRecord
 
             If listGrid Is Nothing And listView Is Nothing Then
@@ -271,12 +273,12 @@ Public NotInheritable Class RecordGridForm33
         End Try
     End Sub
     Private Sub SetNavigationVisible(ByVal visible As Boolean)
-        FirstRecordButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        PreviousRecordButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        NextRecordButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        LastRecordButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        PositionStaticItem.Visibility = CType(CInt(visible), BarItemVisibility)
-        RecordCountStaticItem.Visibility = CType(CInt(visible), BarItemVisibility)
+        FirstRecordButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        PreviousRecordButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        NextRecordButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        LastRecordButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        PositionStaticItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        RecordCountStaticItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
     End Sub
     Private Sub ClearFields()
         Try
@@ -370,6 +372,8 @@ Public NotInheritable Class RecordGridForm33
                 Dim newId As Integer = DataAccess2.ExecuteScalarInTransaction(saveSql, True)
                 If newId > 0 Then
                     recordId = newId
+                    parentKeyValues.Clear()
+                    parentKeyValues.Add(CStr(newId))
                     isNewRecord = False
                     SaveButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
                     Text = CallerVerifier.GetString2(-1142509856) & SerialTextEdit.Text
@@ -392,7 +396,8 @@ Public NotInheritable Class RecordGridForm33
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             Return True
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             Return False
         Finally
             SaveButton.Enabled = True
@@ -423,14 +428,14 @@ Public NotInheritable Class RecordGridForm33
                 Dim dr As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If dr = DialogResult.Yes Then
                     SaveButton_ItemClick(Nothing, Nothing)
+                    If isModified Then Exit Sub
                 ElseIf dr = DialogResult.Cancel Then
                     Exit Sub
                 End If
-            Else
-                isNewRecord = True
-                recordId = 0
-                RecordGridForm33_Load(Nothing, Nothing)
             End If
+            isNewRecord = True
+            recordId = 0
+            RecordGridForm33_Load(Nothing, Nothing)
         Catch
         End Try
     End Sub
@@ -447,7 +452,7 @@ Public NotInheritable Class RecordGridForm33
             If dr = DialogResult.Yes Then
                 If Not ValidateInputs() Then Return False
                 SaveButton_ItemClick(Nothing, Nothing)
-                Return True
+                Return Not isModified
             End If
             If dr = DialogResult.No Then Return True
             If dr = DialogResult.Cancel Then Return False
@@ -529,9 +534,10 @@ Public NotInheritable Class RecordGridForm33
         End Try
     End Sub
     Private Sub UpdateDetailSummary()
+        Dim reader As OleDbDataReader = Nothing
         Try
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142509723) & recordId.ToString & CallerVerifier.GetString2(-1144100262)
-            Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+            reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
 
             Dim values As String = String.Empty
             If reader.HasRows Then
@@ -547,6 +553,8 @@ Public NotInheritable Class RecordGridForm33
             DataAccess2.ExecuteNonQueryWithProgress(sql, databaseName, affected, 30)
             reader.Close()
         Catch
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
     Private Sub DetailGridView_ValidateRow(ByVal sender As Object, ByVal e As ValidateRowEventArgs) Handles DetailGridView.ValidateRow
@@ -619,11 +627,13 @@ Public NotInheritable Class RecordGridForm33
     Private Sub ImagePathTextEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ImagePathTextEdit.EditValueChanged
         isModified = True
 
+        Dim previousImage As Image = ImagePictureEdit.Image
         If File.Exists(ImagePathTextEdit.Text) Then
             ImagePictureEdit.Image = Image.FromFile(ImagePathTextEdit.Text)
         Else
             ImagePictureEdit.Image = Nothing
         End If
+        If previousImage IsNot Nothing Then previousImage.Dispose()
     End Sub
 
 End Class
