@@ -61,6 +61,9 @@ Public NotInheritable Class RecordGridForm34
     ''' </summary>
     Private Sub getAuditFind()
         Try
+            For Each existing As DevExpress.XtraGrid.GridGroupSummaryItem In DataView.GroupSummary
+                If existing.FieldName = "document" AndAlso Object.Equals(existing.Tag, 2) Then Exit Sub
+            Next
 
             Dim sm As New DevExpress.XtraGrid.GridGroupSummaryItem()
             sm.FieldName = "document"
@@ -75,6 +78,7 @@ Public NotInheritable Class RecordGridForm34
     End Sub
 
     Public Sub LoadData()
+        Dim reader As OleDbDataReader = Nothing
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim table As New DataTable
@@ -97,7 +101,6 @@ Public NotInheritable Class RecordGridForm34
             DataAccess.AddIntColumn(table, "bukcredit", -1, False, 0, False)
 
             Dim row As DataRow
-            Dim reader As OleDbDataReader
             ' Takes rows where either audit_id or doc_id matches, oldest first.
             Dim SQLString As String = "select * from insymvnt WHERE audit_id = " & Me.RecordId.ToString() & " OR doc_id = " & Me.RecordId.ToString() & " Order By date_time_created"
             reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, SQLString, True)
@@ -188,6 +191,7 @@ Public NotInheritable Class RecordGridForm34
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Ошибка"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Also runs on the Exit Sub taken when there is no data, so the splash always closes.
+            If reader IsNot Nothing Then reader.Close()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -260,11 +264,27 @@ Public NotInheritable Class RecordGridForm34
         Try
             Dim rowInfo = TryCast(e.Info, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridGroupRowInfo)
             Dim cn As String = rowInfo.Column.FieldName
-            ' Example: decSumm 3, decSImm 1 gives "Группа document [X]. (2 На счету 3 Рез. счет
+            Dim summ As Decimal = 0
+            Dim simm As Decimal = 0
+            CountGroupRows(e.RowHandle, summ, simm)
+            ' Example: 3 "500" rows and 1 other row give "Группа document [X]. (2 На счету 3 Рез. счет
             ' 1)". The "(" opened in the format is closed by the appended text.
-            rowInfo.GroupText = String.Format("Группа {0} [{1}]. ({2}", cn, rowInfo.GroupValueText, CStr(decSumm - decSImm) & " На счету " & CStr(decSumm) & " Рез. счет " & CStr(decSImm) & ")")
+            rowInfo.GroupText = String.Format("Группа {0} [{1}]. ({2}", cn, rowInfo.GroupValueText, CStr(summ - simm) & " На счету " & CStr(summ) & " Рез. счет " & CStr(simm) & ")")
         Catch
         End Try
+    End Sub
+
+    Private Sub CountGroupRows(rowHandle As Integer, ByRef summ As Decimal, ByRef simm As Decimal)
+        For i As Integer = 0 To DataView.GetChildRowCount(rowHandle) - 1
+            Dim child As Integer = DataView.GetChildRowHandle(rowHandle, i)
+            If DataView.IsGroupRow(child) Then
+                CountGroupRows(child, summ, simm)
+            ElseIf CStr(DataView.GetRowCellValue(child, "credit")) = "500" Then
+                summ += 1
+            Else
+                simm += 1
+            End If
+        Next
     End Sub
 
     Private Sub DataViewCustomSummaryCalculate(sender As Object, e As DevExpress.Data.CustomSummaryEventArgs) Handles DataView.CustomSummaryCalculate
