@@ -107,7 +107,15 @@ Public NotInheritable Class RecordGridForm36
                     dataView.CloseEditor()
                     If dataView.UpdateCurrentRow Then
                         ' No reload here because the form is about to close.
+                        Dim wasSaved As Boolean = isSaved
+                        isSaved = False
                         SaveGridData(False)
+                        If Not isSaved Then
+                            isSaved = wasSaved
+                            e.Cancel = True
+                        End If
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel keeps the form open with its edits intact.
@@ -205,6 +213,7 @@ Public NotInheritable Class RecordGridForm36
             deletedKeys.Clear()
             dataGrid.DataSource = DataAccess2.FillDataTable(selectQuery, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Closes the wait form even when the fill throws.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -273,7 +282,7 @@ Public NotInheritable Class RecordGridForm36
                 End If
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             saveItem.Enabled = True
         End Try
