@@ -85,7 +85,7 @@ Public NotInheritable Class RecordGridForm37
                 ' ResultrowHandle is the row count right after the first load, so this needs added
                 ' rows, e.g. 10 loaded and 11 now gives 11 > 10.
                 If Not GridHelper.ValidateLookUpEdit(_objLookUpEdit, String.Empty, False, False) And DataGridView.DataRowCount > ResultrowHandle Then
-                    _objLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("SELECT " & _lookUpReturn & " FROM " & _connectionStringName)
+                    _objLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("SELECT MAX(" & _lookUpReturn & ") FROM " & _connectionStringName)
                 End If
             End If
 
@@ -109,8 +109,14 @@ Public NotInheritable Class RecordGridForm37
                 If dialogResult = Windows.Forms.DialogResult.Yes Then
                     DataGridView.CloseEditor()
                     ' DataSaving runs only if the current row commits; ValidateRow can refuse it,
-                    ' and then nothing is saved.
+                    ' and then nothing is saved and the form stays open.
+                    Dim wasSaved As Boolean = LookUpFormIsClose
+                    LookUpFormIsClose = False
                     If DataGridView.UpdateCurrentRow Then DataSaving(False)
+                    If Not LookUpFormIsClose Then
+                        e.Cancel = True
+                        LookUpFormIsClose = wasSaved
+                    End If
                 ElseIf dialogResult = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -165,6 +171,7 @@ Public NotInheritable Class RecordGridForm37
                 If _dboewc.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                     Close()
+                    Exit Sub
                 End If
 
                 GridHelper.SetColumnLayoutValue("Id", CallerVerifier.GetString2(-1144246835), _dboewc)
