@@ -109,13 +109,19 @@ Public NotInheritable Class RecordGridForm38
 
                     gridView.CloseEditor()
                     ' UpdateCurrentRow returns False when ValidateRow rejects the row, for example
-                    ' an empty naziv. Nothing is saved then, and e.Cancel stays unset.
+                    ' an empty naziv. Nothing is saved then, and the close is cancelled.
                     If gridView.UpdateCurrentRow() Then
 
                         ' Passes False because the form is closing, so reloading the grid would be
                         ' wasted work.
+                        Dim savedBefore As Boolean = dataSaved
+                        dataSaved = False
                         SaveChanges(False)
+                        If Not dataSaved Then e.Cancel = True
+                        dataSaved = dataSaved OrElse savedBefore
 
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
@@ -171,6 +177,7 @@ Public NotInheritable Class RecordGridForm38
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("naziv", CallerVerifier.GetString2(-1144246832), columnLists)
@@ -231,7 +238,8 @@ Public NotInheritable Class RecordGridForm38
 
             gridControl.DataSource = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
 
             SplashScreenManager.CloseForm(False)
@@ -303,8 +311,8 @@ Public NotInheritable Class RecordGridForm38
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             saveButton.Enabled = True
         End Try
