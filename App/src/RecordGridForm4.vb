@@ -71,8 +71,13 @@ Public Class RecordGridForm4
 
                 If rsl = DialogResult.Yes Then
                     RecordView.CloseEditor()
-                    ' The save runs only if the current row passes validation.
+                    Dim kaydedildi As Boolean = guncelleme
+                    guncelleme = False
+                    ' The save runs only if the current row passes validation. Closing is
+                    ' cancelled when the row is invalid or the save does not succeed.
                     If RecordView.UpdateCurrentRow() Then Call Fradd_FormClosed(False)
+                    If Not guncelleme Then e.Cancel = True
+                    guncelleme = guncelleme Or kaydedildi
                 ElseIf rsl = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -115,6 +120,7 @@ Public Class RecordGridForm4
             If oed.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("This record does not exist in the db!"), TranslationModule.Translate("Info"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("Tutar", "Numeric", oed)
