@@ -26,6 +26,7 @@ Public NotInheritable Class RecordGridForm40
     ''' This holds the keys of rows removed from the grid until they are saved. LoadData empties it.
     ''' </summary>
     Private deletedRows As New List(Of String)
+    Private saveFailed As Boolean
     Private rupositoryLookUpEdit As New RepositoryItemLookUpEdit
     Private rupositoryLookUpEditSost As New RepositoryItemLookUpEdit
     ''' <summary>
@@ -69,8 +70,8 @@ Public NotInheritable Class RecordGridForm40
     End Sub
     ''' <summary>
     ''' A Yes answer saves without reloading because the form is going away. Cancel keeps the window
-    ''' open, and No drops pending edits and deletions. If the current row fails validation, nothing
-    ''' is saved and closing goes on.
+    ''' open, and No drops pending edits and deletions. If the current row fails validation or the
+    ''' save fails, nothing is lost: the window stays open.
     ''' </summary>
     Private Sub FORM_CircolariForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
@@ -80,6 +81,9 @@ Public NotInheritable Class RecordGridForm40
                     DataGridView.CloseEditor()
                     If DataGridView.UpdateCurrentRow Then
                         Call Me.SaveRows(False)
+                        If saveFailed Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf Ritorno = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
@@ -174,6 +178,7 @@ Public NotInheritable Class RecordGridForm40
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Ojcodic", CallerVerifier.GetString2(-1144231721), columnLists)
             GridHelper.SetColumnLayoutValue("scorta", CallerVerifier.GetString2(-1143199720), columnLists)
@@ -208,10 +213,13 @@ Public NotInheritable Class RecordGridForm40
     Private Sub LoadData()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            Dim table As DataTable = DataAccess2.FillDataTable(sSql, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
             deletedRows.Clear()
-            DataGrid.DataSource = DataAccess2.FillDataTable(sSql, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -268,12 +276,14 @@ Public NotInheritable Class RecordGridForm40
     ''' </summary>
     Private Sub SaveRows(ByVal reload As Boolean)
         Try
+            saveFailed = True
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, DataGridView, tabella_db, sSelect, oDatabase_field, columnLists, columnNames, rowValues, deletedRows, Nothing, Nothing, False) Then
+                saveFailed = False
                 If reload Then LoadData()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             SaveItem.Enabled = True
         End Try
@@ -386,8 +396,10 @@ Public NotInheritable Class RecordGridForm40
             If DataAccess.IsDirty Then
                 query = CallerVerifier.GetString2(-1143321125)
                 sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
+                Try
                 If sqlReader.HasRows Then
                     view.BeginUpdate()
+                    Try
                     While sqlReader.Read()
                         view.AddNewRow()
                         view.SetRowCellValue(view.FocusedRowHandle, view.Columns.Item("Ojcodic"), sqlReader("Ojcodic"))
@@ -397,15 +409,21 @@ Public NotInheritable Class RecordGridForm40
                         view.UpdateCurrentRow()
                         count += 1
                     End While
+                    Finally
                     view.EndUpdate()
+                    End Try
                 End If
+                Finally
                 sqlReader.Close()
+                End Try
                 sqlReader = Nothing
             Else
                 query = CallerVerifier.GetString2(-1143320919)
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
+                Try
                 If oleReader.HasRows Then
                     view.BeginUpdate()
+                    Try
                     While oleReader.Read()
                         view.AddNewRow()
                         view.SetRowCellValue(view.FocusedRowHandle, view.Columns.Item("Ojcodic"), oleReader("Ojcodic"))
@@ -415,9 +433,13 @@ Public NotInheritable Class RecordGridForm40
                         view.UpdateCurrentRow()
                         count += 1
                     End While
+                    Finally
                     view.EndUpdate()
+                    End Try
                 End If
+                Finally
                 oleReader.Close()
+                End Try
                 oleReader = Nothing
             End If
             ' count is the number of records read, including any row the grid did not accept.
