@@ -149,6 +149,7 @@ Public NotInheritable Class RecordGridForm41
       If view Is Nothing Then Return
       GridHelper.ExportGridView(GridControl, view, CStr(ComboEditItem.EditValue), False, True)
     Catch ex As Exception
+      XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 
@@ -227,6 +228,7 @@ Public NotInheritable Class RecordGridForm41
   Private Sub GridView_DoubleClick(sender As Object, e As EventArgs) Handles GridView.DoubleClick
     ' A focused data row is required. Its id value is passed to the detail window.
     Dim row As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
+    If row Is Nothing Then Return
     FormLauncher.OpenGridWindow(Me, CInt(row(CallerVerifier.GetString2(-1144101327))), GridControl, String.Empty, Nothing, False, GridView)
   End Sub
 
@@ -298,6 +300,7 @@ Public NotInheritable Class RecordGridForm41
         End If
       End If
     Catch ex As Exception
+      XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 
@@ -343,6 +346,7 @@ Public NotInheritable Class RecordGridForm41
         If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then RefreshGrid(Nothing, Nothing)
       End If
     Catch ex As Exception
+      XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 
