@@ -20,6 +20,7 @@ Public Class RecordGridForm42
     Dim ListaCamposGuardarPosic As New List(Of String)
     Dim ListaPosicion As New List(Of String)
     Dim ListaGrabar As New List(Of String)
+    Dim UltimaGrabacionOk As Boolean
     Dim RepositoryItemLkpEdit As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
     Dim RepositoryItemSLookUpEdit As New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
     Public ParentId As Integer
@@ -60,6 +61,9 @@ Public Class RecordGridForm42
                     If Me.MainGridView.UpdateCurrentRow() Then
                         'Grabo los datos
                         EventoClickGrabar(False)
+                        If Not UltimaGrabacionOk Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf PreguntaGrabar = Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the form open with all edits in place. No lets it close without
@@ -137,6 +141,7 @@ Public Class RecordGridForm42
             If BDaño.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("La Tabla da‚os en la Bases de Datos no coincide."), TranslationModule.Translate("Tabla Oxidada"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("Calorie", "Id_Desemp", BDaño)
@@ -178,10 +183,14 @@ Public Class RecordGridForm42
             ' The wait form is closed in Finally so a failed query does not leave it open.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' ListaGrabar feeds the unsaved-changes check on close and the delete helper. It is
-            ' emptied on every reload.
+            ' emptied on every successful reload; a failed fill gives Nothing and changes neither.
+            Dim table As DataTable = DataAccess2.FillDataTable(CargarTablaSQLConFiltros, "")
+            If table Is Nothing Then Exit Sub
+            Grid.DataSource = table
             ListaGrabar.Clear()
-            Grid.DataSource = DataAccess2.FillDataTable(CargarTablaSQLConFiltros, "")
-        Catch : Finally
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -217,7 +226,9 @@ Public Class RecordGridForm42
             ' Disabling blocks only the bar button. F6 and the context menu call
             ' btnDevexGrabar_ItemClick directly.
             SaveItem.Enabled = False
+            UltimaGrabacionOk = False
             If GridHelper.SaveModifiedGridRows(Me, MainGridView, SQLd, CargarTablaSQL, Phases, BDaño, listacamposFg, ListaCamposGuardarPosic, ListaGrabar, Nothing, Nothing, False) Then
+                UltimaGrabacionOk = True
                 ' Reloading replaces the data source and empties ListaGrabar. Closing passes False
                 ' to skip it.
                 If recargar = True Then
