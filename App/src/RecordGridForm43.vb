@@ -24,6 +24,7 @@ Public NotInheritable Class RecordGridForm43
     Private orderByClause As String
     Private updateValues As New List(Of String)
     Private insertValues As New List(Of String)
+    Private saveSucceeded As Boolean = False
     ''' <summary>
     ''' Holds the keys of rows deleted in the grid that are not yet written. It is cleared on every
     ''' load, so a reload drops queued deletions that were never saved.
@@ -65,7 +66,9 @@ Public NotInheritable Class RecordGridForm43
                     Me.DataView.CloseEditor()
                     ' Saving happens only if the focused row passes validation. There is no reload
                     ' because the form is going away.
+                    Me.saveSucceeded = False
                     If Me.DataView.UpdateCurrentRow Then Call SaveChanges(False)
+                    If Not Me.saveSucceeded Then e.Cancel = True
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
@@ -92,6 +95,7 @@ Public NotInheritable Class RecordGridForm43
             If Me.columnLists.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1143201455), CallerVerifier.GetString2(-1143199720), Me.columnLists)
@@ -194,7 +198,9 @@ Public NotInheritable Class RecordGridForm43
             ' This blocks a second save while one is running. Finally turns it back on even after
             ' an exception.
             Me.SaveItem.Enabled = False
+            Me.saveSucceeded = False
             If GridHelper.SaveModifiedGridRows(Me, Me.DataView, Me.tableName, Me.selectCommand, Me.keyFieldName, Me.columnLists, Me.columnNames, Me.updateValues, Me.deletedKeys, Nothing, Nothing, True) Then
+                Me.saveSucceeded = True
                 ' A reload happens only when the helper reports success, so failed edits stay
                 ' visible for correction.
                 If reload = True Then Call LoadData()
