@@ -76,9 +76,14 @@ Partial Public NotInheritable Class RecordGridForm44
                 Dim msg As Integer = XtraMessageBox.Show(TranslationModule.Translate("有資料變更，是否儲存？"), TranslationModule.Translate("提醒"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If msg = System.Windows.Forms.DialogResult.Yes Then
                     ' CloseEditor commits the value still in the cell editor, and UpdateCurrentRow
-                    ' runs row validation; a row that fails validation is not saved.
+                    ' runs row validation; a row that fails validation is not saved. The window
+                    ' stays open unless the save succeeds.
                     MainView.CloseEditor()
+                    Dim savedBefore As Boolean = _boo_switch
+                    _boo_switch = False
                     If Me.MainView.UpdateCurrentRow() Then Main1(False)
+                    If Not _boo_switch Then e.Cancel = True
+                    _boo_switch = _boo_switch Or savedBefore
                 ElseIf msg = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -166,11 +171,13 @@ Partial Public NotInheritable Class RecordGridForm44
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Reloading clears the keys of deleted rows, so deletions that were not yet saved are
-            ' dropped.
+            ' dropped. A failed fill gives Nothing and changes neither.
+            Dim table As DataTable = DataAccess2.FillDataTable(str_select_command, dt_Main_Table)
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
             ref_Code_list.Clear()
-            DataGrid.DataSource = DataAccess2.FillDataTable(str_select_command, dt_Main_Table)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             ' The wait form is closed even when loading fails; in that case the grid keeps its
             ' previous data source.
@@ -227,7 +234,7 @@ Partial Public NotInheritable Class RecordGridForm44
                 If Reload Then Load_Main_data()
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("提醒"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveItem.Enabled = True     '按鈕可用
         End Try
