@@ -140,7 +140,13 @@ Public Class RecordGridForm45
                     ' fails, in which case nothing is saved.
                     If DataGridView.UpdateCurrentRow Then
                         ' Richiama il salvataggio delle modifiche
+                        Dim salvatoPrima As Boolean = caricamentoFatto
+                        caricamentoFatto = False
                         Save_Dati(False)
+                        If Not caricamentoFatto Then e.Cancel = True
+                        caricamentoFatto = caricamentoFatto Or salvatoPrima
+                    Else
+                        e.Cancel = True
                     End If
                     '
                 ElseIf result = Windows.Forms.DialogResult.Cancel Then
