@@ -104,9 +104,19 @@ Public Class RecordGridForm46
                 reponse = XtraMessageBox.Show(TranslationModule.Translate("Certaines modifications n'ont pas été enregistrées." & vbNewLine & "Souhaitez-vous enregistrer maintenant ?"), TranslationModule.Translate("Données modifiées"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If reponse = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
-                    ' UpdateCurrentRow runs ValidateRow; if the row is rejected, nothing is saved
-                    ' and the close still goes ahead because e.Cancel stays False.
-                    If GridView.UpdateCurrentRow() Then Save_Click(False)
+                    ' UpdateCurrentRow runs ValidateRow; if the row is rejected or the save does not
+                    ' succeed, nothing is saved and the form stays open.
+                    If GridView.UpdateCurrentRow() Then
+                        Dim previouslySaved As Boolean = dataSaved
+                        dataSaved = False
+                        Save_Click(False)
+                        If Not dataSaved Then
+                            dataSaved = previouslySaved
+                            e.Cancel = True
+                        End If
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf reponse = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -237,7 +247,8 @@ Public Class RecordGridForm46
             ' dropped with it.
             deletedKeys.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(fullQuery, "RELATION_LIGNE")
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' In Finally so the wait form closes even when the fill throws.
             SplashScreenManager.CloseForm(False)
@@ -317,7 +328,8 @@ Public Class RecordGridForm46
                     RefreshGrid()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
