@@ -17,6 +17,7 @@ Public NotInheritable Class RecordGridForm47
     Private _changed As List(Of String) = New List(Of String)
     Private _Slownik As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Private _parent_value As String
+    Private _saveSucceeded As Boolean
 
     ''' <summary>
     ''' A focus_value of "-1" focuses no row, and an empty parent_value shows all rows.
@@ -67,9 +68,14 @@ Public NotInheritable Class RecordGridForm47
                 Dim result As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("gc2"), TranslationModule.Translate("gc3"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.Yes Then
                     GridView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved and the form still
-                    ' closes.
-                    If GridView.UpdateCurrentRow Then SaveChanges(False)
+                    ' If the current row fails validation or the save fails, the form stays
+                    ' open.
+                    If GridView.UpdateCurrentRow Then
+                        SaveChanges(False)
+                        If Not _saveSucceeded Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -115,6 +121,7 @@ Public NotInheritable Class RecordGridForm47
             If _carg.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Wybierz co najmniej jedną kolumnę"), TranslationModule.Translate("Błąd"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("cp_206", "Nazwa", _carg)
             GridHelper.SetColumnLayoutValue("IdSlownika", "Słownik", _carg)
@@ -155,13 +162,13 @@ Public NotInheritable Class RecordGridForm47
     Private Sub LoadData()
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            ' If filling fails, the grid keeps its previous data source and _changed is kept.
+            DataGrid.DataSource = DataAccess2.FillDataTable(_cmd_SqlText, "Dane")
             ' Pending changes are forgotten on every load, so Refresh drops unsaved edits without
             ' asking.
             _changed.Clear()
-            ' If filling fails, the grid keeps its previous data source, but _changed is already
-            ' empty.
-            DataGrid.DataSource = DataAccess2.FillDataTable(_cmd_SqlText, "Dane")
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -218,12 +225,15 @@ Public NotInheritable Class RecordGridForm47
             ' The button stays disabled while saving so a second click cannot start another save.
             ' Finally re-enables it even after an error.
             SaveItem.Enabled = False
+            _saveSucceeded = False
             If GridHelper.SaveModifiedGridRows(Me, GridView, _SQL_SOURCE, _NazwaEtykiety, _KeyField, _carg, _Columns, _DefaultCaptions, _changed, Nothing, Nothing, False) Then
+                _saveSucceeded = True
                 If reload Then
                     LoadData()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
