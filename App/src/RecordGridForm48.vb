@@ -60,6 +60,7 @@ Public NotInheritable Class RecordGridForm48
   ''' </summary>
   Dim Lock As Integer = 0
   Dim SavdRes As Boolean = False
+  Dim SaveFailed As Boolean = False
 
   ''' <summary>
   ''' Set when access is denied, so that closing skips the save prompt.
@@ -103,7 +104,7 @@ Public NotInheritable Class RecordGridForm48
         ' overwritten when the grid now holds more rows than it did right after loading. For
         ' example, with 12 rows at load and 13 now, the new record's key is written back.
         If Not GridHelper.ValidateLookUpEdit(PTitle, String.Empty, False, False) And GridView.DataRowCount > Lock Then
-          PTitle.EditValue = DataAccess2.ExecuteScalarInt("Select " & PRK & " From " & Pname)
+          PTitle.EditValue = DataAccess2.ExecuteScalarInt("Select Max(" & PRK & ") From " & Pname)
         End If
       End If
 
@@ -129,6 +130,7 @@ Public NotInheritable Class RecordGridForm48
           If GridView.UpdateCurrentRow() Then
             ' There is no reload here because the form is closing.
             SaveChanges(False)
+            If SaveFailed Then e.Cancel = True
           End If
         ElseIf dgr = DialogResult.Cancel Then
           ' Cancel keeps the window open with all pending edits and deletions intact.
@@ -169,6 +171,7 @@ Public NotInheritable Class RecordGridForm48
       If ts.Fields Is Nothing Then
         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate("خطای دسترسی"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
+        Exit Sub
       End If
 
       ' These values are written into ts before ApplyColumnLayout reads it.
@@ -226,9 +229,11 @@ Public NotInheritable Class RecordGridForm48
 
       ' Plock is emptied before rebinding, so pending entries from the old data never apply to the
       ' new rows.
+      Dim dt As Object = DataAccess2.FillDataTable(Pselq, CallerVerifier.GetString2(-1144099859))
       Plock.Clear()
-      DataGrid.DataSource = DataAccess2.FillDataTable(Pselq, CallerVerifier.GetString2(-1144099859))
-    Catch
+      DataGrid.DataSource = dt
+    Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     Finally
       ' The wait form is closed in Finally, so a failed query does not leave it on screen.
       DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -290,6 +295,7 @@ Public NotInheritable Class RecordGridForm48
       ' Disabling the item blocks a second save while this one runs. Finally re-enables it even
       ' when the save throws.
       SaveItem.Enabled = False
+      SaveFailed = False
 
       ' SavdRes turns True only on a successful save. FormClosed refreshes the calling lookup and
       ' repository only in that case.
@@ -299,8 +305,9 @@ Public NotInheritable Class RecordGridForm48
           FillDataGrid()
         End If
       End If
-    Catch
-
+    Catch ex As Exception
+      SaveFailed = True
+      GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     Finally
       SaveItem.Enabled = True
     End Try
