@@ -110,10 +110,14 @@ Partial Public Class RecordGridForm49
                 If answer = Windows.Forms.DialogResult.Yes Then
                     ' CloseEditor pushes the value from an open cell editor into the row, and
                     ' UpdateCurrentRow commits it. If row validation fails, nothing is saved and
-                    ' the form still closes.
+                    ' the form stays open.
                     MainView.CloseEditor()
+                    Dim savedBefore As Boolean = dataSaved
+                    dataSaved = False
                     ' Passes False because a reload is pointless while the form is closing.
                     If MainView.UpdateCurrentRow Then SaveChanges(False)
+                    If dataSaved = False Then e.Cancel = True
+                    dataSaved = dataSaved Or savedBefore
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -254,6 +258,7 @@ Partial Public Class RecordGridForm49
                                                            Windows.Forms.MessageBoxButtons.OK, _
                                                            Windows.Forms.MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Item", "Name", columnLists)
             GridHelper.SetColumnLayoutValue("Name", "", columnLists)
@@ -375,7 +380,7 @@ Partial Public Class RecordGridForm49
     Private Sub SaveChanges(ByVal refreshAfterSave As Boolean)
         Try
             ' Disabled while saving so the button cannot start a second save. The Finally block
-            ' re-enables it even when the save throws, and exceptions are swallowed.
+            ' re-enables it even when the save throws, and exceptions are shown as a timed alert.
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, MainView, formKey, tableFilter, keyField, columnLists, columnNames, originalValues, deletedIds, Nothing, Nothing, False) Then
                 ' Set only on a successful save. FormClosed uses it to decide whether to refresh
@@ -387,7 +392,8 @@ Partial Public Class RecordGridForm49
                     RefreshItem_ItemClick(Nothing, Nothing)
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("" & ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
