@@ -182,7 +182,9 @@ Public NotInheritable Class RecordGridForm5
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(RecordGrid, selectQuery)
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString)
         Finally
             ' The wait form is closed in Finally, so a failed reload never leaves it on screen.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -240,7 +242,8 @@ Public NotInheritable Class RecordGridForm5
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142440689)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             End If
 
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString)
         End Try
     End Sub
 
