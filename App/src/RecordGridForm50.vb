@@ -111,7 +111,16 @@ Public NotInheritable Class RecordGridForm50
 
                     ' UpdateCurrentRow runs ValidateRow. If the current row is rejected, nothing
                     ' is saved. Mentes(False) skips the reload because the form is closing.
-                    If GridView.UpdateCurrentRow Then Mentes(False)
+                    ' Closing is cancelled when the row is rejected or the save does not succeed.
+                    If GridView.UpdateCurrentRow Then
+                        Dim korabbiValtozas As Boolean = ValtozasTortent
+                        ValtozasTortent = False
+                        Mentes(False)
+                        If Not ValtozasTortent Then e.Cancel = True
+                        ValtozasTortent = ValtozasTortent Or korabbiValtozas
+                    Else
+                        e.Cancel = True
+                    End If
 
                 ElseIf valasz = DialogResult.Cancel Then
 
@@ -146,14 +155,15 @@ Public NotInheritable Class RecordGridForm50
     Private Sub Poszt()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' Pending deletions belong to the old data, so they are dropped before the reload.
-            TorlesLista.Clear()
-
             'Adatok lekérdezése
             DataGrid.DataSource = DataAccess2.FillDataTable(LekerdezesSql, CallerVerifier.GetString2(-1144099859))
 
-        Catch
+            ' Pending deletions belong to the old data, so they are dropped once the reload succeeds.
+            TorlesLista.Clear()
 
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The wait form is closed here even when the query fails.
             SplashScreenManager.CloseForm(False)
@@ -228,6 +238,7 @@ Public NotInheritable Class RecordGridForm50
             If fd.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144201457), CallerVerifier.GetString2(-1144223804), fd)
@@ -333,8 +344,8 @@ Public NotInheritable Class RecordGridForm50
 
             End If
 
-        Catch
-
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveItem.Enabled = True
         End Try
