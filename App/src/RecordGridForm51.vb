@@ -27,6 +27,8 @@ Public NotInheritable Class RecordGridForm51
         Else
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        MultiSelectCheckItem.Checked = OptionsSelection_MultiSelect
+        MultiSelectModeItem.Checked = OptionsSelection_MultiSelectMode
         ' CShort limits width and height to 32767; a larger value throws OverflowException inside
         ' the constructor.
         FormLauncher.RestoreFormBounds(Me, CShort(genişlik), CShort(yükseklik))
@@ -338,10 +340,7 @@ Public NotInheritable Class RecordGridForm51
             Dim notall = New List(Of String)
             Dim satirlar As Integer() = GridView.GetSelectedRows
             For Each sirabul In satirlar
-                ' Each selected row adds the same entry three times, so 4 selected rows give 12
-                ' entries while the prompt below reports 4.
-                notall.Add("KOPATMEDYA=" & GridView.GetRowCellValue(sirabul, "IlanIdNo") & "")
-                notall.Add("KOPATMEDYA=" & GridView.GetRowCellValue(sirabul, "IlanIdNo") & "")
+                ' Each selected row adds one entry, so the count matches the prompt below.
                 notall.Add("KOPATMEDYA=" & GridView.GetRowCellValue(sirabul, "IlanIdNo") & "")
             Next
 
