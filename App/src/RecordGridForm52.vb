@@ -43,7 +43,9 @@ Partial Public NotInheritable Class RecordGridForm52
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(ShowMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(ShowMultiSelectMode), BarItemVisibility)
         ' Load later calls subtvb_MultiSelect and subtvb_MultiSelectAction, which overwrite these
-        ' two settings from MultiSelectModeItem and MultiSelectItem. Both items start checked.
+        ' two settings from MultiSelectModeItem and MultiSelectItem. Both items take the arguments here.
+        MultiSelectItem.Checked = MultiSelect
+        MultiSelectModeItem.Checked = RowSelectMode
         GridView1.OptionsSelection.MultiSelect = MultiSelect
         If RowSelectMode Then
             GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -144,7 +146,8 @@ Partial Public NotInheritable Class RecordGridForm52
             If obj IsNot Nothing Then
                 GridHelper.ExportGridView(RecordGrid, obj, CStr(SearchEditItem.EditValue), False, True)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     ''' <summary>
@@ -379,7 +382,8 @@ Partial Public NotInheritable Class RecordGridForm52
                     ' The report receives every selected BIND_ID as one joined string.
                     rp.Parameters("BIND_PARAM_ID").Value = cnStr
                     rp.ShowPreview()
-                Catch
+                Catch ex As Exception
+                    GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                 Finally
                     ' The cursor is restored even when building or previewing the report fails.
                     Me.Cursor = Cursors.Arrow
