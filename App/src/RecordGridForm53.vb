@@ -284,7 +284,7 @@ Public NotInheritable Class RecordGridForm53
 
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
 
             ' In Finally so the wait form closes even when the query fails.
@@ -400,7 +400,7 @@ Public NotInheritable Class RecordGridForm53
 
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
 
             ' Reenable grid update button
