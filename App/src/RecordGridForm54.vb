@@ -257,6 +257,7 @@ Public Class RecordGridForm54
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' LoadGrid reports its own errors, and the Finally closes the wait form in every case.
             LoadGrid()
+            UpdateSelectedCount(-1, False)
         Catch ex As Exception
 
         Finally
@@ -555,13 +556,13 @@ Public Class RecordGridForm54
             Next
 
             If Co.Length > 0 Then _
-                Co = Co.Substring(0, Co.Length - 1)
+                Co = Co.Substring(0, Co.Length - 2)
 
             If Co2.Length > 0 Then _
-                Co2 = Co2.Substring(0, Co2.Length - 1)
+                Co2 = Co2.Substring(0, Co2.Length - 2)
 
             If Co3.Length > 0 Then _
-                Co3 = Co3.Substring(0, Co3.Length - 1)
+                Co3 = Co3.Substring(0, Co3.Length - 2)
 
         Catch ex As Exception
         End Try
@@ -636,6 +637,7 @@ Public Class RecordGridForm54
 
                 XtraMessageBox.Show(TranslationModule.Translate("Thông tin này đã bị xóa, bạn không thể sửa."),
                                     TranslationModule.Translate("Thông Báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End If
 
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208788)) Then
