@@ -108,6 +108,8 @@ Public NotInheritable Class RecordGridForm56
             column.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
             column.DisplayFormat.FormatString = CallerVerifier.GetString2(-1144251394) & FormLauncher.ColorSchemeIndex.ToString()
             column.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            MainGridView.Columns.Add(column)
+            column.Visible = True
         Catch ex As Exception
 
         End Try
@@ -203,6 +205,7 @@ Public NotInheritable Class RecordGridForm56
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144250686), columnLists)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212385), CallerVerifier.GetString2(-1144212439), columnLists)
@@ -257,6 +260,7 @@ Public NotInheritable Class RecordGridForm56
             deletedKeys.Clear()
             MainGridControl.DataSource = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
 
         Finally
             SplashScreenManager.CloseForm(False)
@@ -316,6 +320,7 @@ Public NotInheritable Class RecordGridForm56
                 If reload Then VeriGetir()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString(), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             SaveItem.Enabled = True
