@@ -75,7 +75,11 @@ Public NotInheritable Class RecordGridForm57
                     ' The open cell editor must be committed first, otherwise its value would not
                     ' reach the row being validated.
                     GridView.CloseEditor()
+                    Dim changedBefore As Boolean = isDataChanged
+                    isDataChanged = False
                     If GridView.UpdateCurrentRow Then SaveData(False)
+                    If Not isDataChanged Then e.Cancel = True
+                    isDataChanged = isDataChanged Or changedBefore
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -105,6 +109,7 @@ Public NotInheritable Class RecordGridForm57
             If columnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Bad Request"), TranslationModule.Translate("System Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), columnLayout)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144676110), CallerVerifier.GetString2(-1144146270), columnLayout)
@@ -152,14 +157,19 @@ Public NotInheritable Class RecordGridForm57
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             deletedRows.Clear()
             GridControl.DataSource = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
-        Catch
+        Catch ex As Exception
+            Throw
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
     Private Sub RefreshItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles RefreshItem.ItemClick
-        LoadData()
+        Try
+            LoadData()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        End Try
     End Sub
 
     Private Sub DeleteItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles DeleteItem.ItemClick
@@ -210,7 +220,8 @@ Public NotInheritable Class RecordGridForm57
                 isDataChanged = True
                 If reload Then LoadData()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
