@@ -40,6 +40,7 @@ Public NotInheritable Class RecordGridForm58
     Private CrFcRefresh As Boolean = False
     Private _deletedList As New List(Of String)
     Private _needsave As Boolean = False
+    Private _saveFailed As Boolean = False
 
     ''' <summary>
     ''' NmFCFilter names the key column used for focusing, deleting and the post-save lookup.
@@ -115,6 +116,7 @@ Public NotInheritable Class RecordGridForm58
                         If RecordView.UpdateCurrentRow Then
                             ' No reload here because the form is closing.
                             SaveData(False)
+                            If _saveFailed Then e.Cancel = True
                         End If
                     Case MsgBoxResult.Cancel
                         e.Cancel = True
@@ -197,12 +199,13 @@ Public NotInheritable Class RecordGridForm58
     Private Sub LoadData()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' Queued deletions are dropped on every reload. SaveItem only reloads, so unsaved
-            ' edits and deletions are discarded.
-            lisGridDeleted.Clear()
-            ' The empty Catch leaves the previous data source in place if the query fails.
+            ' Queued deletions are dropped on every successful reload. SaveItem only reloads, so
+            ' unsaved edits and deletions are discarded.
+            ' If the query fails, the previous data source stays in place and the error is shown.
             RecordGrid.DataSource = DataAccess2.FillDataTable(CrSqCommand, CallerVerifier.GetString2(-1144099859))
-        Catch
+            lisGridDeleted.Clear()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -256,13 +259,16 @@ Public NotInheritable Class RecordGridForm58
     Private Sub SaveData(pRefreshForm As Boolean)
         Try
             ' Disabled during the save. Finally re-enables it even if the save throws.
+            _saveFailed = True
             UpdateItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, Me.RecordView, tbl, CrSqTable, Txfilterrowref, tblSetting, lisColHead, lisGridEditable, lisGridDeleted, Nothing, Nothing, False) Then
+                _saveFailed = False
                 CrFcRefresh = True
                 ' Reload only when asked. The close path passes False.
                 If pRefreshForm Then LoadData()
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             UpdateItem.Enabled = True
         End Try
