@@ -69,8 +69,8 @@ Public NotInheritable Class RecordGridForm59
 
     Private Sub RecordGridForm59_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' Set when the licence check closes the window, so no save question is asked for a
-            ' form that never loaded data.
+            ' Set when the licence check or a missing schema closes the window, so no save
+            ' question is asked for a form that never loaded data.
             If skipClosePrompt Then
                 Exit Sub
             End If
@@ -85,6 +85,8 @@ Public NotInheritable Class RecordGridForm59
                     RecordView.CloseEditor()
                     If RecordView.UpdateCurrentRow Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
@@ -146,7 +148,9 @@ Public NotInheritable Class RecordGridForm59
             columnLayout = DataAccess2.GetTableSchema(tableName)
             If columnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                skipClosePrompt = True
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), columnLayout)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144133894), CallerVerifier.GetString2(-1144146270), columnLayout)
@@ -210,7 +214,7 @@ Public NotInheritable Class RecordGridForm59
             ' form even if the fill fails.
             DataGrid.DataSource = DataAccess2.FillDataTable(selectQuery, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
-
+            Throw
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -225,7 +229,7 @@ Public NotInheritable Class RecordGridForm59
             RecordView.FocusedRowHandle = focusedRow
             RecordView.MakeRowVisible(RecordView.FocusedRowHandle)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -283,7 +287,7 @@ Public NotInheritable Class RecordGridForm59
                 End If
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveItem.Enabled = True
         End Try
