@@ -25,6 +25,7 @@ Public NotInheritable Class RecordGridForm6
     Private _ListOldFinds As New List(Of String)
     Private _Repositoryundeleted As RepositoryItemLookUpEdit
     Private _IsClose As Boolean = False
+    Private _lastSaveOk As Boolean = False
     Private _LookUpValue As New RepositoryItemLookUpEdit()
 
     ''' <summary>
@@ -63,7 +64,9 @@ Public NotInheritable Class RecordGridForm6
                     RecordsView.CloseEditor()
                     ' Saves only if the edited row passes ValidateRow. False skips the reload
                     ' because the form is closing.
+                    _lastSaveOk = False
                     If RecordsView.UpdateCurrentRow() Then SaveChanges(False)
+                    If Not _lastSaveOk Then e.Cancel = True
                 ElseIf x = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -104,6 +107,7 @@ Public NotInheritable Class RecordGridForm6
             If _tablelay.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Lấy thông tin bảng Art lỗi"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Return
             End If
 
             GridHelper.SetColumnLayoutValue("DispName", "Tên", _tablelay)
@@ -143,10 +147,11 @@ Public NotInheritable Class RecordGridForm6
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Deletions recorded in this list belong to the old data source, so a reload drops
             ' them without saving.
-            _ListOldFinds.Clear()
             GridControl.DataSource = DataAccess2.FillDataTable(_where, "Data")
+            _ListOldFinds.Clear()
         Catch ex As Exception
-
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -199,6 +204,7 @@ Public NotInheritable Class RecordGridForm6
             ' back on even after an error.
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, RecordsView, _MrName, _whereRecType, _keyFieldName, _tablelay, _arrayVisible, _arrayType, _ListOldFinds, Nothing, Nothing, False) Then
+                _lastSaveOk = True
                 ExportHelper.ShowCapacityWarning()
                 ' Only the toolbar and menu save pass True; the save on close passes False.
                 If rel Then
@@ -206,7 +212,7 @@ Public NotInheritable Class RecordGridForm6
                 End If
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveItem.Enabled = True
         End Try
