@@ -94,9 +94,10 @@ Public Class RecordGridForm60
                 If YesNoCancel = DialogResult.Yes Then
                     RecordsView.CloseEditor()
                     ' UpdateCurrentRow returns False when the current row fails validation.
-                    ' Nothing is saved then, but closing is not cancelled by this branch.
+                    ' Nothing is saved then, and closing is cancelled, as it is when the save fails.
+                    e.Cancel = True
                     If RecordsView.UpdateCurrentRow = True Then
-                        SaveChanges(False)
+                        If GridHelper.SaveModifiedGridRows(Me, RecordsView, _tableName, _selectSource, _keyFieldName, _columnLists, _columnNames, _originalValues, _deletedKeys, Nothing, Nothing, False) Then e.Cancel = False
                     End If
                 ElseIf YesNoCancel = DialogResult.Cancel Then
                     e.Cancel = True
@@ -337,10 +338,13 @@ Public Class RecordGridForm60
 
     ''' <summary>
     ''' Adds a Count summary on the grouping column. It runs after every data load and every
-    ''' generation run, and each call appends a new item to GroupSummary.
+    ''' generation run, and adds the item to GroupSummary only when it is not there yet.
     ''' </summary>
     Private Sub AddGroupSummary()
         Try
+            For Each existing As DevExpress.XtraGrid.GridGroupSummaryItem In RecordsView.GroupSummary
+                If existing.FieldName = CallerVerifier.GetString2(-1144307830) AndAlso existing.SummaryType = DevExpress.Data.SummaryItemType.Count Then Return
+            Next
             Dim GridGroupSumItem As New DevExpress.XtraGrid.GridGroupSummaryItem()
             GridGroupSumItem.FieldName = CallerVerifier.GetString2(-1144307830)
             GridGroupSumItem.SummaryType = DevExpress.Data.SummaryItemType.Count
@@ -546,15 +550,19 @@ Public Class RecordGridForm60
         Try
             Dim inUse As Boolean = False
             If _editMode = 1 Then
-                ' Only the focused row's id is checked, and only in edit mode 1. A new row has no
-                ' id yet (DBNull) and is never blocked.
-                If Not RecordsView.GetRowCellValue(RecordsView.FocusedRowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
-                    Dim rowId As Integer = CInt(RecordsView.GetRowCellValue(RecordsView.FocusedRowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))))
-                    If IsKeyInUse(rowId) Then
-                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142513728)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        inUse = True
+                ' The ids of the focused and selected rows are checked, only in edit mode 1. A new
+                ' row has no id yet (DBNull) and is never blocked.
+                Dim rowHandles As New List(Of Integer)(RecordsView.GetSelectedRows())
+                If Not rowHandles.Contains(RecordsView.FocusedRowHandle) Then rowHandles.Add(RecordsView.FocusedRowHandle)
+                For Each rowHandle As Integer In rowHandles
+                    If Not inUse AndAlso RecordsView.IsDataRow(rowHandle) AndAlso Not RecordsView.GetRowCellValue(rowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+                        Dim rowId As Integer = CInt(RecordsView.GetRowCellValue(rowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))))
+                        If IsKeyInUse(rowId) Then
+                            XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142513728)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            inUse = True
+                        End If
                     End If
-                End If
+                Next
             End If
             ' Keys collected into _deletedKeys are passed to SaveModifiedGridRows on save.
             ' RefreshData clears them, so a reload before saving drops the pending deletions.
@@ -735,6 +743,7 @@ Public Class RecordGridForm60
         End Try
     End Sub
     Private Sub GenerateRowsItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles GenerateRowsItem.ItemClick
+        Dim updating As Boolean = False
         Try
 
             Dim BrojRedakaValue, BrojRedakaValue2, DodajMe As Integer
@@ -767,6 +776,7 @@ Public Class RecordGridForm60
                     SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     ' Repainting is suspended while the rows are added one by one.
                     RecordsView.BeginUpdate()
+                    updating = True
                     ' Codes are built from the key value and a serial that rises on every pass. A
                     ' serial whose code is already in the grid is skipped, not counted. So the
                     ' loop adds exactly DodajMe rows, and the serials used can go past DodajMe:
@@ -794,6 +804,7 @@ Public Class RecordGridForm60
                         End If
                     Loop Until BrojRedakaValue = DodajMe
                     RecordsView.EndUpdate()
+                    updating = False
                     SplashScreenManager.CloseForm(False)
 
                 End If
@@ -839,6 +850,7 @@ Public Class RecordGridForm60
 
                     SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     RecordsView.BeginUpdate()
+                    updating = True
                     ' The loop ends only after brojUnosa codes not already in the grid have been
                     ' added. A drawn code that is already present is drawn again and not counted,
                     ' so brojUnosa must not exceed the number of free codes of length duljina.
@@ -865,6 +877,7 @@ Public Class RecordGridForm60
                     Loop Until BrojRedakaValue2 = brojUnosa
 
                     RecordsView.EndUpdate()
+                    updating = False
                     SplashScreenManager.CloseForm(False)
                 End If
             End If
@@ -874,6 +887,7 @@ Public Class RecordGridForm60
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144507277) & ex.Message.ToString, 10000)
 
         Finally
+            If updating Then RecordsView.EndUpdate()
             AddGroupSummary()
             ' CloseForm(False) does not throw when no wait form is open, so closing again here
             ' covers exits by exception between ShowForm and CloseForm.
