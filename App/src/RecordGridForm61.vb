@@ -110,8 +110,6 @@ Public NotInheritable Class RecordGridForm61
             ' The cell shows values in the edit mask format instead of the default date display.
             dateEditor.Mask.UseMaskAsDisplayFormat = True
             Me.RecordsGrid.RepositoryItems.Add(dateEditor)
-            Me.RecordsView.Columns("IsSms").ColumnEdit = dateEditor
-            Me.RecordsView.Columns("BlockAttempts").ColumnEdit = dateEditor
             Me.RecordsView.Columns("UpdatedDate").ColumnEdit = dateEditor
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -130,7 +128,7 @@ Public NotInheritable Class RecordGridForm61
             ServiceRegistry.SetSlot84(Me)
             columnLists = DataAccess2.GetTableSchema(layoutName)
             ' A schema with no Fields is handled the same way as refused access.
-            If columnLists.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate("Δεν δικαιούστε να εισέρθετε στην παρούσα φόρμα!"), TranslationModule.Translate("Ενημέρωση"), MessageBoxButtons.OK, MessageBoxIcon.Stop) : Me.Close()
+            If columnLists.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate("Δεν δικαιούστε να εισέρθετε στην παρούσα φόρμα!"), TranslationModule.Translate("Ενημέρωση"), MessageBoxButtons.OK, MessageBoxIcon.Stop) : Me.Close() : Return
             GridHelper.SetColumnLayoutValue("Id", "Κωδικός", columnLists)
             GridHelper.SetColumnLayoutValue("Email", "Email", columnLists)
             GridHelper.SetColumnLayoutValue("Name", "Ονοματεπωνυμο", columnLists)
@@ -259,8 +257,8 @@ Public NotInheritable Class RecordGridForm61
                     Me.LoadData()
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
