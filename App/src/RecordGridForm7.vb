@@ -34,6 +34,7 @@ Public NotInheritable Class RecordGridForm7
     Public StoreId As Integer
     Public UserId As Integer
     Private IsGroupMode As Boolean
+    Private LastSaveSucceeded As Boolean
 
 
     ''' <summary>
@@ -79,7 +80,9 @@ Public NotInheritable Class RecordGridForm7
                 Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     RecordsView.CloseEditor()
+                    LastSaveSucceeded = False
                     If RecordsView.UpdateCurrentRow() Then SaveChanges(False)
+                    If Not LastSaveSucceeded Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -267,6 +270,9 @@ Public NotInheritable Class RecordGridForm7
 
     Private Sub AddGroupSummary()
         Try
+            For Each existing As DevExpress.XtraGrid.GridGroupSummaryItem In RecordsView.GroupSummary
+                If existing.FieldName = CallerVerifier.GetString2(-1144307830) AndAlso existing.SummaryType = DevExpress.Data.SummaryItemType.Count Then Return
+            Next
             Dim newSumItem As New DevExpress.XtraGrid.GridGroupSummaryItem()
             newSumItem.FieldName = CallerVerifier.GetString2(-1144307830)
             newSumItem.SummaryType = DevExpress.Data.SummaryItemType.Count
@@ -279,10 +285,13 @@ Public NotInheritable Class RecordGridForm7
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Reloaded data replaces any rows marked for deletion, so their pending keys are
-            ' dropped. If the fill throws, the grid keeps its previous data source.
+            ' dropped once the fill succeeds. If the fill throws, the grid keeps its previous
+            ' data source.
+            Dim loadedData As Object = DataAccess2.FillDataTable(QueryText, CallerVerifier.GetString2(-1144099859))
             DeletedKeys.Clear()
-            GridControl.DataSource = DataAccess2.FillDataTable(QueryText, CallerVerifier.GetString2(-1144099859))
+            GridControl.DataSource = loadedData
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -347,11 +356,13 @@ Public NotInheritable Class RecordGridForm7
             ' re-enables it even after an error.
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, RecordsView, TableName, BaseQuery, KeyColumn, ColumnInfo, GridColumns, OldValues, DeletedKeys, Nothing, Nothing, False) Then
+                LastSaveSucceeded = True
                 ' The reload happens only when the save reports success, so failed rows stay
                 ' visible for correction.
                 If reload Then LoadData()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             SaveItem.Enabled = True
         End Try
@@ -447,20 +458,23 @@ Public NotInheritable Class RecordGridForm7
     End Sub
 
     ''' <summary>
-    ''' The in-use check runs only in EditMode 1 and only for a focused row that has a saved id; new
+    ''' The in-use check runs only in EditMode 1 and for each selected row that has a saved id; new
     ''' rows skip it. Keys of removed rows go to DeletedKeys and reach the database only on save.
     ''' </summary>
     Private Sub DeleteRows()
         Try
             Dim isUsed As Boolean = False
             If EditMode = 1 Then
-                If RecordsView.GetRowCellValue(RecordsView.FocusedRowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then
-                    Dim recordId As Integer = CInt(RecordsView.GetRowCellValue(RecordsView.FocusedRowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))))
-                    If IsRecordInUse(recordId) Then
-                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142513728)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
-                        isUsed = True
+                For Each rowHandle As Integer In RecordsView.GetSelectedRows()
+                    If RecordsView.GetRowCellValue(rowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then
+                        Dim recordId As Integer = CInt(RecordsView.GetRowCellValue(rowHandle, RecordsView.Columns(CallerVerifier.GetString2(-1144101327))))
+                        If IsRecordInUse(recordId) Then
+                            XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142513728)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                            isUsed = True
+                            Exit For
+                        End If
                     End If
-                End If
+                Next
             End If
             If Not isUsed Then GridHelper.CollectAndDeleteSelectedRows(RecordsView, DeletedKeys, KeyColumn)
         Catch ex As Exception
