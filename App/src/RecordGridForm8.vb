@@ -26,6 +26,7 @@ Public Class RecordGridForm8
    Dim _auxList2 As New List(Of String)
    Dim _lookUpEditItem As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit ' editor
    Dim _update As Boolean = False
+   Dim _saveFailed As Boolean = False
    ''' <summary>
    ''' konstruktor
    ''' </summary>
@@ -97,7 +98,10 @@ Public Class RecordGridForm8
                ' saved.
                GridView.CloseEditor()
                ' False means the grid is not reloaded after saving, because the form is closing.
-               If GridView.UpdateCurrentRow Then UpdateRecord(False)
+               If GridView.UpdateCurrentRow Then
+                  UpdateRecord(False)
+                  If _saveFailed Then e.Cancel = True
+               End If
             ElseIf msg = Windows.Forms.DialogResult.Cancel Then
                e.Cancel = True
             End If
@@ -139,6 +143,7 @@ Public Class RecordGridForm8
          If _tableInfo.Fields Is Nothing Then
             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Tabulka nebyla nalezena."), TranslationModule.Translate("Chyba"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
+            Exit Sub
          End If
          GridHelper.SetColumnLayoutValue("Typ", "Typ", _tableInfo)
          GridHelper.SetColumnLayoutValue("Hodnota", "Hodnota", _tableInfo)
@@ -181,7 +186,7 @@ Public Class RecordGridForm8
    End Sub
    ''' <summary>
    ''' This reloads the grid data. _rowData is cleared first so that entries tracked for the save
-   ''' and delete helpers do not survive a reload. Load errors are swallowed, and the splash form is
+   ''' and delete helpers do not survive a reload. Load errors are shown in an alert, and the splash form is
    ''' always closed in Finally.
    ''' </summary>
    Private Sub SetupColumns()
@@ -191,7 +196,8 @@ Public Class RecordGridForm8
          _rowData.Clear()
          DataGrid.DataSource = DataAccess2.FillDataTable(_readSql, "FixedData")
 
-      Catch
+      Catch ex As Exception
+         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
       Finally
          DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
       End Try
@@ -243,14 +249,17 @@ Public Class RecordGridForm8
          ' The button is disabled to block a second save while one is running. Finally re-enables
          ' it even when saving throws.
          SaveItem.Enabled = False
+         _saveFailed = True
          If GridHelper.SaveModifiedGridRows(Me, GridView, _IdTableName, _writeSql _
                                          , _FieldName, _tableInfo, _ColumnList, _dataColumnList, _rowData, Nothing, Nothing, False) Then
+            _saveFailed = False
             ExportHelper.ShowCapacityWarning()
             ' The data is reloaded only when called from the Save button, and only after a
             ' successful save.
             If AddNewRow Then SetupColumns()
          End If
-      Catch
+      Catch ex As Exception
+         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
       Finally
          SaveItem.Enabled = True
       End Try
@@ -267,7 +276,7 @@ Public Class RecordGridForm8
          Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
          GridHelper.ValidateColumnNotEmpty(view, "Typ", e, True)
          GridHelper.ValidateColumnNotEmpty(view, "Hodnota", e, True)
-         GridHelper.ValidateColumnNotEmpty(view, "Hodnota", e, True)
+         GridHelper.ValidateColumnNotEmpty(view, "Popis", e, True)
       Catch
       End Try
    End Sub
