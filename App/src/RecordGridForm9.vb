@@ -41,7 +41,9 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
 
         ' Load later replays MultiSelectModeItem_CheckedChanged and
         ' RowSelectionItem_CheckedChanged, which overwrite MultiSelect and MultiSelectMode from
-        ' those items' check states. The values set here last only until Load runs.
+        ' those items' check states, so the items are set from the same arguments.
+        RowSelectionItem.Checked = showmultile
+        MultiSelectModeItem.Checked = Singleselect
         DataView.OptionsSelection.MultiSelect = showmultile
         If Singleselect Then
             DataView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -142,10 +144,11 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
             Dim view As GridView = TryCast(DataGrid.MainView, GridView)
             If view Is Nothing Then Return
             ' The combo's current text is passed as the export choice. Any export failure is
-            ' swallowed without a message.
+            ' shown in a timed alert.
             GridHelper.ExportGridView(DataGrid, view, CStr(LookupEditItem.EditValue), False, True)
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         End Try
     End Sub
@@ -271,6 +274,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
                 lst.Add(CStr(CallerVerifier.GetString2(-1142054097) & DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144253922)))
                 lst.Add(CStr(CallerVerifier.GetString2(-1142054113) & DataView.GetRowCellValue(rowHandle, DataView.Columns(CallerVerifier.GetString2(-1144101327))) & CallerVerifier.GetString2(-1144100262)))
             Next
+            If DataAccess2.RunScriptsWithProgressAndSql(Me, lst, 30, Nothing, 1, True, Nothing, String.Empty, Nothing, True, String.Empty) Then ReloadGridState(Nothing, Nothing)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
@@ -340,6 +344,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, lst, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then ReloadGridState(Nothing, Nothing)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         End Try
     End Sub
