@@ -25,6 +25,7 @@ Public NotInheritable Class RecordListForm
     Dim likeTableColumns As List(Of String) = New List(Of String)
     Dim RepoChecked As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Dim formClosingAllowed As Boolean = False
+    Dim lastSaveSucceeded As Boolean = False
     Dim RepoCheckedValue As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
 
 
@@ -83,6 +84,9 @@ Public NotInheritable Class RecordListForm
                     RecordGridView.CloseEditor()
                     If RecordGridView.UpdateCurrentRow() Then
                         savingData(False)
+                        If Not lastSaveSucceeded Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf rslt = vbCancel Then
@@ -157,6 +161,7 @@ Public NotInheritable Class RecordListForm
             If tableInfo.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Nuk ka te dhenat e tabeles "), TranslationModule.Translate("Kufizim"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Id", "Id", tableInfo)
             GridHelper.SetColumnLayoutValue("Kodi", "Kodi", tableInfo)
@@ -213,10 +218,10 @@ Public NotInheritable Class RecordListForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletions refer to the rows being replaced, so they are dropped with them.
-            deletedColumnNames.Clear()
             RecordGrid.DataSource = DataAccess2.FillDataTable(selectLiketablesql, "Lista e Pagesave")
-        Catch
-
+            deletedColumnNames.Clear()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' In Finally so the wait form never stays open after a failed query.
             SplashScreenManager.CloseForm(False)
@@ -288,6 +293,7 @@ Public NotInheritable Class RecordListForm
             ' Disabled during the save so a second click cannot start an overlapping save. Finally
             ' re-enables it even after an exception.
             SaveButtonItem.Enabled = False
+            lastSaveSucceeded = False
             If GridHelper.SaveModifiedGridRows(
                                     Me,
                                     RecordGridView,
@@ -299,6 +305,7 @@ Public NotInheritable Class RecordListForm
                                     rowHandleChanged,
                                     deletedColumnNames,
                                     Nothing, Nothing, True) Then
+                lastSaveSucceeded = True
                 ' Reload happens only after a save that returned True. A failed save keeps the
                 ' user's edits in the grid.
                 If reloadLista Then
@@ -307,7 +314,8 @@ Public NotInheritable Class RecordListForm
             End If
 
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveButtonItem.Enabled = True
         End Try
