@@ -31,6 +31,7 @@ Public NotInheritable Class RecordListForm10
     Private PersenPajak As Decimal
     Private HargaHitung As Decimal
     Private SkipEvents As Boolean = False
+    Private SimpanBerhasil As Boolean = False
 
     Public Sub New(PrNamaTabelCrud As String,
                    Optional PrKolomKunci As String = "Id",
@@ -54,6 +55,7 @@ Public NotInheritable Class RecordListForm10
         ' the autofilter toggle.
         If EnableTombolCari Then : BarCheckItem4.Visibility = BarItemVisibility.Always : Else : BarCheckItem4.Visibility = BarItemVisibility.Never : End If
         If EnableTombolTambah Then : BGA.Visibility = BarItemVisibility.Always : Else : BGA.Visibility = BarItemVisibility.Never : End If
+        If EnableTombolPrint Then : BarBtnPrint.Visibility = BarItemVisibility.Always : BarButtonItem2.Visibility = BarItemVisibility.Always : Else : BarBtnPrint.Visibility = BarItemVisibility.Never : BarButtonItem2.Visibility = BarItemVisibility.Never : End If
     End Sub
 #Region "FORM LOAD"
     Private Sub ReposInsentifCustomer_CloseUp(sender As Object, e As CloseUpEventArgs)
@@ -81,6 +83,9 @@ Public NotInheritable Class RecordListForm10
                     ViewReporting.CloseEditor()
                     If ViewReporting.UpdateCurrentRow Then
                         TutupFormSetelahSimpan(False)
+                        If Not SimpanBerhasil Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf iRes = DialogResult.Cancel Then ' Cancel closing form
                     e.Cancel = True
@@ -101,6 +106,7 @@ Public NotInheritable Class RecordListForm10
             If sqlTabelUtama.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Struktur tabel tidak dapat dibaca."), TranslationModule.Translate("Kesalahan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             MainMenuHelper.GetEditionName()
             GridHelper.SetColumnLayoutValue("NamaBarang", "Nama Barang", sqlTabelUtama)
@@ -128,6 +134,7 @@ Public NotInheritable Class RecordListForm10
             ' Data must be loaded before the column layout, formats and editors are applied, since
             ' those look up grid columns by name.
             MuatData()
+            If GridRF.DataSource Is Nothing Then Exit Sub
             GridHelper.ApplyColumnLayout(ViewReporting, sqlTabelUtama, FieldView)
             ' These lists are sized by FieldView.Count, so they must be created after
             ' ApplyColumnLayout has been given FieldView.
@@ -233,6 +240,7 @@ Public NotInheritable Class RecordListForm10
             ' so nothing recorded against the old rows survives.
             GridRF.DataSource = DataAccess2.FillDataTable(sqlQuery, "NoBarang")
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -291,14 +299,17 @@ Public NotInheritable Class RecordListForm10
             ' The save button is disabled for the duration of the save. The Finally block
             ' re-enables it even when saving fails.
             btnBaru.Enabled = False
+            SimpanBerhasil = False
             ' The save is given the idNota filter column and value set in Load, so these must stay
             ' in step with the WHERE clause there.
             If GridHelper.SaveModifiedGridRows(Me, ViewReporting, sqlTabelUtamaNamaTabel, sqlSelect, NamaKolomKunci, sqlTabelUtama, FieldView, FieldValuesSimpan, FieldFilterValuesStruktur, FilterKolom, FieldFilterValuesData, False) Then
+                SimpanBerhasil = True
                 If MuatUlang Then
                     MuatData()
                 End If
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert("Kesalahan : " & ex.Message.ToString(), 10000)
         Finally
             btnBaru.Enabled = True
         End Try
