@@ -52,6 +52,8 @@ Public NotInheritable Class RecordListForm11
 
     Private updateTableComplete As Boolean = False
 
+    Private saveHataVar As Boolean = False
+
     Private HatalandimYinede_KapatamadimAma_Calistirdim As Boolean = False
 
     ''' <summary>
@@ -136,7 +138,7 @@ Public NotInheritable Class RecordListForm11
                 If Response = System.Windows.Forms.DialogResult.Yes Then
 
                     ' CloseEditor commits the open cell and UpdateCurrentRow runs ValidateRow. If
-                    ' validation fails, nothing is saved and closing continues.
+                    ' validation fails, nothing is saved and the form stays open.
                     GridView.CloseEditor()
 
                     If GridView.UpdateCurrentRow() Then
@@ -144,6 +146,12 @@ Public NotInheritable Class RecordListForm11
                         ' Passes False because the form is closing, so there is no need to reload
                         ' the grid.
                         saveUpdata(False)
+
+                        If saveHataVar Then e.Cancel = True
+
+                    Else
+
+                        e.Cancel = True
 
                     End If
 
@@ -282,11 +290,11 @@ Public NotInheritable Class RecordListForm11
 
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            ' Reloading replaces the rows, so deletions that were not saved are dropped.
-            deleteSourceRows.Clear()
-
             ' If loading fails, the error is swallowed and the previous data source stays.
             GridControl.DataSource = DataAccess2.FillDataTable(getirmeSorgusu, "Liste")
+
+            ' Reloading replaces the rows, so deletions that were not saved are dropped.
+            deleteSourceRows.Clear()
 
         Catch
 
@@ -365,6 +373,8 @@ Public NotInheritable Class RecordListForm11
 
         Try
 
+            saveHataVar = True
+
             ' Disabled while saving to block a second save. Finally re-enables it even if the save
             ' throws.
             Me.SaveItem.Enabled = False
@@ -374,11 +384,15 @@ Public NotInheritable Class RecordListForm11
                 ' Read by FormClosed to refresh the calling lookup.
                 updateTableComplete = True
 
+                saveHataVar = False
+
                 If showGrid = True Then getirOtoGrid()
 
             End If
 
-        Catch
+        Catch ex As Exception
+
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
 
