@@ -177,6 +177,7 @@ Public Class RecordListForm12
 
             Call GridHelper.ExportGridView(GridControl, view, CStr(ComboEditItem.EditValue), False, True)
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -220,6 +221,7 @@ Public Class RecordListForm12
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Call DataAccess2.BindGridFromCode(GridControl, _strOldTableName)
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' This runs even when binding fails. False keeps CloseForm from throwing if the wait
             ' form is already gone.
@@ -281,6 +283,7 @@ Public Class RecordListForm12
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142440689)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -326,6 +329,7 @@ Public Class RecordListForm12
                 Call GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144822765)), 10000)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -386,6 +390,7 @@ Public Class RecordListForm12
                 srf.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -442,6 +447,7 @@ Public Class RecordListForm12
             Dim picker As New RowPickerForm(importTable, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, CallerVerifier.GetString2(-1144842721), Nothing)
             Call Me.AddOwnedForm(picker)
             picker.ShowDialog()
+            picker.Dispose()
 
             If FormLauncher.ItemIds.Count > 0 Then
                 Dim scripts As New List(Of String)
@@ -482,10 +488,10 @@ Public Class RecordListForm12
                     ' existing row. Each match shows its own message, so one row can raise
                     ' several.
                     For Each existingRow As DataRow In existingTable.Rows
-                        If row(CallerVerifier.GetString2(-1144374720)) = existingRow(CallerVerifier.GetString2(-1144374720)) Then
+                        If Not IsDBNull(row(CallerVerifier.GetString2(-1144374720))) AndAlso Not IsDBNull(existingRow(CallerVerifier.GetString2(-1144374720))) AndAlso row(CallerVerifier.GetString2(-1144374720)) = existingRow(CallerVerifier.GetString2(-1144374720)) Then
                             XtraMessageBox.Show(CallerVerifier.GetString2(-1142449120) & row(CallerVerifier.GetString2(-1144374720)) & CallerVerifier.GetString2(-1142448657), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                             exists = True
-                        ElseIf row(CallerVerifier.GetString2(-1144246894)) = existingRow(CallerVerifier.GetString2(-1144246894)) Then
+                        ElseIf Not IsDBNull(row(CallerVerifier.GetString2(-1144246894))) AndAlso Not IsDBNull(existingRow(CallerVerifier.GetString2(-1144246894))) AndAlso row(CallerVerifier.GetString2(-1144246894)) = existingRow(CallerVerifier.GetString2(-1144246894)) Then
                             XtraMessageBox.Show(CallerVerifier.GetString2(-1142448690) & row(CallerVerifier.GetString2(-1144246894)) & CallerVerifier.GetString2(-1142448657), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                             exists = True
                         End If
