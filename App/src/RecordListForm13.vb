@@ -89,17 +89,21 @@ Public NotInheritable Class RecordListForm13
                     RecordView.CloseEditor()
 
                     ' UpdateCurrentRow runs ValidateRow on the focused row. If it fails, nothing
-                    ' is saved, and since Cancel is not set the window still closes.
+                    ' is saved and the window stays open.
                     If RecordView.UpdateCurrentRow = True Then
 
                         ' No reload here because the window is closing.
                         SaveChanges(False)
 
+                    Else
+
+                        e.Cancel = True
+
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
 
-                    ' Only Cancel keeps the window open. No closes it and discards the changes.
+                    ' Cancel keeps the window open. No closes it and discards the changes.
                     e.Cancel = True
 
                 End If
@@ -144,7 +148,7 @@ Public NotInheritable Class RecordListForm13
 
             ColumnLayout = DataAccess2.GetTableSchema(TableName)
 
-            If ColumnLayout.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Close()
+            If ColumnLayout.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Close() : Exit Sub
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144204538), CallerVerifier.GetString2(-1144246832), ColumnLayout)
 
