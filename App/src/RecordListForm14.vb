@@ -81,7 +81,7 @@ Public NotInheritable Class RecordListForm14 : Inherits DevExpress.XtraEditors.X
                     Me.RecordGridView.CloseEditor()
                     ' CloseEditor commits the cell being typed. UpdateCurrentRow then runs row
                     ' validation, and the save runs only if it passes.
-                    If Me.RecordGridView.UpdateCurrentRow Then Call SaveChanges(False)
+                    If Me.RecordGridView.UpdateCurrentRow Then Call SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = 2 Then
                     e.Cancel = True
                 End If
@@ -114,6 +114,7 @@ Public NotInheritable Class RecordListForm14 : Inherits DevExpress.XtraEditors.X
             If columnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Impossibile trovare i parametri della tabella."), TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Data", "Data", columnLayout)
             GridHelper.SetColumnLayoutValue("Percorso", "Percorso file", columnLayout)
@@ -303,7 +304,7 @@ Public NotInheritable Class RecordListForm14 : Inherits DevExpress.XtraEditors.X
 #End Region
 
 #Region "_EVENTI_GRIGLIA_"
-    Private Sub RecordGridView_ShowingEditor(ByVal sender As Object, ByVal e As CancelEventArgs) Handles RecordGridView.ShowingEditor
+    Private Sub RecordGridView_ShownEditor(ByVal sender As Object, ByVal e As EventArgs) Handles RecordGridView.ShownEditor
         Try
             If TypeOf Me.RecordGridView.FocusedColumn.Tag Is Integer AndAlso TypeOf Me.RecordGridView.ActiveEditor Is TextEdit Then
                 Dim editorProperties As RepositoryItemTextEdit = CType(Me.RecordGridView.ActiveEditor, TextEdit).Properties
@@ -312,7 +313,7 @@ Public NotInheritable Class RecordListForm14 : Inherits DevExpress.XtraEditors.X
                 editorProperties.MaxLength = Math.Abs(Me.RecordGridView.FocusedColumn.Tag)
             End If
         Catch ex As Exception
-            GridHelper.ShowTimedAlert("Event ShowingEditor dxgrid.Tag: " + ex.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert("Event ShownEditor dxgrid.Tag: " + ex.Message.ToString, 10000)
         End Try
     End Sub
 
