@@ -151,7 +151,8 @@ Public NotInheritable Class RecordListForm15
             Dim View As GridView = TryCast(DataGrid.MainView, GridView)
             If View Is Nothing Then Return
             GridHelper.ExportGridView(DataGrid, View, CStr(ComboEditItem.EditValue), False, True)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -203,7 +204,8 @@ Public NotInheritable Class RecordListForm15
             ' The wait form is closed in Finally, so a failed rebind cannot leave it open.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(DataGrid, WinName)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -269,7 +271,8 @@ Public NotInheritable Class RecordListForm15
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("لم يتم تحديد أي سجل"), TranslationModule.Translate("تجديد الترخيص"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
