@@ -31,6 +31,7 @@ Public NotInheritable Class RecordListForm16
     Private myRepControl As RepositoryItemLookUpEdit
     Private skipCloseCheck As Boolean = False
     Private userShow As Boolean
+    Private lastSaveOk As Boolean = False
 
     ''' <summary>
     ''' An empty t keeps the designer title. oLookUp and oRepLookUp are refreshed on close, and
@@ -87,9 +88,13 @@ Public NotInheritable Class RecordListForm16
                     ' UpdateCurrentRow and the save see it.
                     RecordGridView.CloseEditor()
                     ' UpdateCurrentRow returns False when the focused row fails validation. In
-                    ' that case nothing is saved, and because e.Cancel stays False the form still
-                    ' closes.
-                    If RecordGridView.UpdateCurrentRow() Then SaveChanges(False)
+                    ' that case, or when the save does not succeed, the form stays open.
+                    If RecordGridView.UpdateCurrentRow() Then
+                        SaveChanges(False)
+                        If Not lastSaveOk Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -216,7 +221,9 @@ Public NotInheritable Class RecordListForm16
             ' Save stays disabled while saving so it cannot start twice. Finally re-enables it
             ' even after an error.
             SaveItem.Enabled = False
+            lastSaveOk = False
             If GridHelper.SaveModifiedGridRows(Me, RecordGridView, tableName, f_SQL_SelectQuery, keyField, myDataStrOrgis, f_DataStr, f_OldValues, f_DeletedKeys, Nothing, Nothing, True) Then
+                lastSaveOk = True
                 ' Reload only after a successful save. On close, reload is False because the form
                 ' is going away.
                 If reload Then LoadData()
@@ -254,7 +261,7 @@ Public NotInheritable Class RecordListForm16
     End Sub
 
     Private Sub RefreshMenuItem_Click(sender As Object, e As EventArgs) Handles RefreshMenuItem.Click
-        DeleteItem_ItemClick(Nothing, Nothing)
+        RefreshItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub AddRowMenuItem_Click(sender As Object, e As EventArgs) Handles AddRowMenuItem.Click
