@@ -93,6 +93,8 @@ Public Class RecordListForm17
                     If RecordGridView.UpdateCurrentRow Then
                         ' Reload is False because the form is closing anyway.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = 2 Then
                     e.Cancel = True
@@ -122,6 +124,7 @@ Public Class RecordListForm17
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             '002 - CONTROLLI PERSONALIZZATI COLONNE & PROPRIETÀ PERSONALIZZATE
             GridHelper.SetColumnLayoutValue("", "", columnLists)
@@ -300,7 +303,7 @@ Public Class RecordListForm17
     End Sub
 
     Private Sub RefreshMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshMenuItem.Click
-        DeleteItem_ItemClick(Nothing, Nothing)
+        RefreshItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub AddMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddMenuItem.Click
