@@ -20,8 +20,8 @@ Public NotInheritable Class RecordListForm18
     Private originalValues As New List(Of String)
     Private currentValues As New List(Of String)
     ''' <summary>
-    ''' Keys of rows removed in the grid. They stay pending until the next save, and every LoadData
-    ''' clears them.
+    ''' Keys of rows removed in the grid. They stay pending until the next save, and every successful
+    ''' LoadData clears them.
     ''' </summary>
     Private deletedKeys As New List(Of String)
     Private spareList1 As New List(Of String)
@@ -99,6 +99,8 @@ Public NotInheritable Class RecordListForm18
                     RecordGridView.CloseEditor()
                     If RecordGridView.UpdateCurrentRow = True Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
@@ -208,6 +210,7 @@ Public NotInheritable Class RecordListForm18
                 If columnLists.Fields Is Nothing Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 ' Every mapping into columnLists has to be set before ApplyColumnLayout reads them
@@ -275,14 +278,15 @@ Public NotInheritable Class RecordListForm18
 
     Private Sub LoadData()
         Try
-            ' A failed load is swallowed and leaves the previous data source in place. Finally
+            ' A failed load is reported and leaves the previous data source in place. Finally
             ' always closes the wait form.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            RecordGrid.DataSource = DataAccess2.FillDataTable(loadQuery, CallerVerifier.GetString2(-1144099859))
             ' Reloading discards the old table, so keys queued for deletion no longer match any
             ' row and must not reach the next save.
             deletedKeys.Clear()
-            RecordGrid.DataSource = DataAccess2.FillDataTable(loadQuery, CallerVerifier.GetString2(-1144099859))
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -415,7 +419,7 @@ Public NotInheritable Class RecordListForm18
 
     Private Sub RecordGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecordGridView.DoubleClick
         ' A row without a key, such as a new unsaved one, opens nothing.
-        If RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+        If IsNothing(RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144101327)))) OrElse RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
         Else
             Dim dov As New MainForm8(False, 0, CallerVerifier.GetString2(-1144101327), CInt(RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144101327)))), RecordGrid, RecordGridView, String.Empty)
             ' Owned forms are minimized and closed together with this form.
