@@ -47,14 +47,14 @@ Public Class RecordListForm19
         _lookUpEdit = _currentedit
         OrderColumnName = order
         If allowadd = True Then
-            FindPanelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            AddRowItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         Else
-            FindPanelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            AddRowItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         End If
         If allowdel = True Then
-            AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            DeleteItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         Else
-            AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            DeleteItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         End If
     End Sub
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -75,6 +75,8 @@ Public Class RecordListForm19
                         .CloseEditor()
                         If .UpdateCurrentRow() Then
                             Call savear(False)
+                        Else
+                            e.Cancel = True
                         End If
                     End With
                 ElseIf result = DialogResult.Cancel Then
@@ -165,6 +167,7 @@ Public Class RecordListForm19
             If cnda.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' Captions are written into cnda here, before ApplyColumnLayout reads it.
@@ -219,6 +222,7 @@ Public Class RecordListForm19
         GetD()
     End Sub
     Private Sub DeleteItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
+        If DeleteItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never Then Exit Sub
         Try
             Dim result As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             ' Both No and Cancel abort the delete.
@@ -292,6 +296,7 @@ Public Class RecordListForm19
     Private Sub DataGrid_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGrid.KeyDown
         ' The Delete key goes through the same confirmation as the delete button.
         If e.KeyCode = Keys.Delete Then
+            If DeleteItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never Then Exit Sub
             Dim result As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If result <> DialogResult.Yes Then
                 Exit Sub
@@ -306,6 +311,7 @@ Public Class RecordListForm19
         DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
     Private Sub AddRowMenuItem_Click(sender As Object, e As EventArgs) Handles AddRowMenuItem.Click
+        If AddRowItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never Then Exit Sub
         MainGridView.AddNewRow()
     End Sub
     Private Sub SelectAllMenuItem_Click(sender As Object, e As EventArgs) Handles SelectAllMenuItem.Click
@@ -315,6 +321,7 @@ Public Class RecordListForm19
         MainGridView.ClearSelection()
     End Sub
     Private Sub AddRowItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddRowItem.ItemClick
+        If AddRowItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never Then Exit Sub
         MainGridView.AddNewRow()
     End Sub
     Private Sub MainGridView_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles MainGridView.InitNewRow
@@ -382,42 +389,54 @@ Public Class RecordListForm19
             If DataAccess.IsDirty = True Then
                 str = CallerVerifier.GetString2(-1143158177)
                 datareader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, str, True)
-                If datareader.HasRows Then
-                    view.BeginUpdate()
-                    While datareader.Read()
-                        ' AddNewRow raises InitNewRow, which may set the parent id. The line after
-                        ' then overwrites that value with the imported one.
-                        view.AddNewRow()
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144428399)), datareader(CallerVerifier.GetString2(-1144428399)))
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144427997)), datareader(CallerVerifier.GetString2(-1144427983)))
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144117929)), datareader(CallerVerifier.GetString2(-1144249907)))
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1143185990)), datareader(CallerVerifier.GetString2(-1144249907)))
-                        ' Each imported row is committed as it goes. Rows reach the database only
-                        ' on the next save.
-                        view.UpdateCurrentRow()
-                        count = count + 1
-                    End While
-                    view.EndUpdate()
-                End If
-                datareader.Close()
+                Try
+                    If datareader.HasRows Then
+                        view.BeginUpdate()
+                        Try
+                            While datareader.Read()
+                                ' AddNewRow raises InitNewRow, which may set the parent id. The line after
+                                ' then overwrites that value with the imported one.
+                                view.AddNewRow()
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144428399)), datareader(CallerVerifier.GetString2(-1144428399)))
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144427997)), datareader(CallerVerifier.GetString2(-1144427983)))
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144117929)), datareader(CallerVerifier.GetString2(-1144249907)))
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1143185990)), datareader(CallerVerifier.GetString2(-1144249907)))
+                                ' Each imported row is committed as it goes. Rows reach the database only
+                                ' on the next save.
+                                view.UpdateCurrentRow()
+                                count = count + 1
+                            End While
+                        Finally
+                            view.EndUpdate()
+                        End Try
+                    End If
+                Finally
+                    datareader.Close()
+                End Try
                 datareader = Nothing
             Else
                 str = CallerVerifier.GetString2(-1143157921)
                 oledatareader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, str, True)
-                If oledatareader.HasRows Then
-                    view.BeginUpdate()
-                    While oledatareader.Read()
-                        view.AddNewRow()
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144428399)), oledatareader(CallerVerifier.GetString2(-1144428399)))
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144427997)), oledatareader(CallerVerifier.GetString2(-1144427983)))
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144117929)), oledatareader(CallerVerifier.GetString2(-1144249907)))
-                        view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1143185990)), oledatareader(CallerVerifier.GetString2(-1144249907)))
-                        view.UpdateCurrentRow()
-                        count = count + 1
-                    End While
-                    view.EndUpdate()
-                End If
-                oledatareader.Close()
+                Try
+                    If oledatareader.HasRows Then
+                        view.BeginUpdate()
+                        Try
+                            While oledatareader.Read()
+                                view.AddNewRow()
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144428399)), oledatareader(CallerVerifier.GetString2(-1144428399)))
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144427997)), oledatareader(CallerVerifier.GetString2(-1144427983)))
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144117929)), oledatareader(CallerVerifier.GetString2(-1144249907)))
+                                view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1143185990)), oledatareader(CallerVerifier.GetString2(-1144249907)))
+                                view.UpdateCurrentRow()
+                                count = count + 1
+                            End While
+                        Finally
+                            view.EndUpdate()
+                        End Try
+                    End If
+                Finally
+                    oledatareader.Close()
+                End Try
                 oledatareader = Nothing
             End If
             ' count is the number of rows added. An empty result reports 0.
