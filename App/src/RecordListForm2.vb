@@ -54,6 +54,8 @@ Public Class RecordListForm2
         Me.MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(_AllowSelectMode)
 
         Me.RecordView.OptionsSelection.MultiSelect = mMultiSelect
+        Me.MultiSelectItem.Checked = mMultiSelect
+        Me.MultiSelectModeItem.Checked = _RowSelect
 
         If _RowSelect Then
             Me.RecordView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -131,6 +133,7 @@ Public Class RecordListForm2
             If view Is Nothing Then Return
             GridHelper.ExportGridView(Me.RecordGrid, view, CStr(Me.ComboEditItem.EditValue), False, True)
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString())
         End Try
     End Sub
 
@@ -176,6 +179,8 @@ Public Class RecordListForm2
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(Me.RecordGrid, GridCode)
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message.ToString())
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -225,6 +230,7 @@ Public Class RecordListForm2
                 XtraMessageBox.Show(TranslationModule.Translate("Select the records to delete first."), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString())
         End Try
     End Sub
 
