@@ -117,7 +117,15 @@ Public NotInheritable Class RecordListForm20
                         Me.GridView1.CloseEditor()
                         If Me.GridView1.UpdateCurrentRow() Then
                             ' No reload, since the form is about to close.
+                            Dim wasSaved As Boolean = _isDirtyFlagSet
+                            _isDirtyFlagSet = False
                             SaveData(False)
+                            If Not _isDirtyFlagSet Then
+                                e.Cancel = True
+                            End If
+                            _isDirtyFlagSet = _isDirtyFlagSet Or wasSaved
+                        Else
+                            e.Cancel = True
                         End If
                     Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
@@ -233,10 +241,11 @@ Public NotInheritable Class RecordListForm20
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletion keys refer to rows of the old data source, so they are dropped when
             ' the data is replaced.
-            _selectedKeyFlds.Clear()
             Me.GridControl1.DataSource = DataAccess2.FillDataTable(_spParamsDefDef, "MainConnection")
+            _selectedKeyFlds.Clear()
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -322,7 +331,8 @@ Public NotInheritable Class RecordListForm20
                     BarButtonItem2_ItemClick(Nothing, Nothing)
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
             BarButtonItem3.Enabled = True
         End Try
