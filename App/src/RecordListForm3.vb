@@ -77,6 +77,8 @@ Public NotInheritable Class RecordListForm3
         stiShowMultiSelect.Visibility = GridHelper.BoolToIndex(xp_el)
 
         viwMain.OptionsSelection.MultiSelect = xp_mm
+        stiMultiSelect.Checked = xp_mm
+        stiShowMultiSelect.Checked = xp_re
         If xp_re = True Then
             viwMain.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
@@ -163,7 +165,8 @@ Public NotInheritable Class RecordListForm3
             Else
                 GridHelper.ExportGridView(grdMain, fvView, CStr(btnSettingWidth.EditValue), False, True)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("Perhatian"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub viwMain_CustomDrawRowIndicator(ByVal fsender As Object, ByVal fCR As RowIndicatorCustomDrawEventArgs) Handles viwMain.CustomDrawRowIndicator
@@ -203,7 +206,8 @@ Public NotInheritable Class RecordListForm3
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(grdMain, frSet1)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -253,7 +257,8 @@ Public NotInheritable Class RecordListForm3
                 XtraMessageBox.Show(TranslationModule.Translate("tidak ada data yang dipilih"), _
                                     TranslationModule.Translate("Perhatian"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("Perhatian"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub mnuGridAdd_Click(sender As Object, e As EventArgs) Handles mnuGridAdd.Click
