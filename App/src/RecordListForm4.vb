@@ -62,6 +62,7 @@ Public NotInheritable Class RecordListForm4
                     ' matching row is read, and an id with no match adds no grid row.
                     queryText = "select * from BC_CashPitakaRec where Id = " & ReceiptId.ToString & " and BudgetId IN (" & CStr(idList(i)) & ")"
                     Dim rd As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
+                    Try
                     If rd.HasRows Then
                         Dim bd As DataRow
                         rd.Read()
@@ -78,6 +79,9 @@ Public NotInheritable Class RecordListForm4
                         rd.Close()
                         rd = Nothing
                     End If
+                    Finally
+                        If rd IsNot Nothing Then rd.Close()
+                    End Try
 
 
                 Next
@@ -111,7 +115,8 @@ Public NotInheritable Class RecordListForm4
                 GridControl.DataSource = Nothing
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message, 10000)
         End Try
 
     End Sub
