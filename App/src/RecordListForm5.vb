@@ -85,8 +85,8 @@ Public NotInheritable Class RecordListForm5
 
             If GridHelper.HasPendingChangesOrDeletions(DataView, deletedIds) Then
                 ' The default button is No, so Enter discards. No falls through and the form
-                ' closes; only Cancel keeps it open. Any exception is swallowed and the close goes
-                ' ahead.
+                ' closes; Cancel or a save that does not complete keeps it open. Any exception is
+                ' swallowed and the close goes ahead.
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate("Kaydedilmemiş değişiklikler var. Kaydetmek istiyor musunuz?"), TranslationModule.Translate("Kayıt Sorgula"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 Select Case answer
                     Case DialogResult.Yes
@@ -94,7 +94,11 @@ Public NotInheritable Class RecordListForm5
 
                         ' Commits the open cell first. The save runs only if the focused row
                         ' passes ValidateRow, and it does not reload because the form is closing.
+                        Dim savedBefore As Boolean = savedChanges
+                        savedChanges = False
                         If DataView.UpdateCurrentRow() Then SaveChanges(False)
+                        If Not savedChanges Then e.Cancel = True
+                        savedChanges = savedChanges Or savedBefore
                     Case DialogResult.Cancel
                         e.Cancel = True
                 End Select
@@ -155,6 +159,7 @@ Public NotInheritable Class RecordListForm5
                 XtraMessageBox.Show(TranslationModule.Translate("Sorgu dosyası bulunamadı. Çalışma alanı kapatılacak. Müşteri eşini ziyaret ediniz."), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' No skipCloseCheck here, so FormClosing still runs its pending-change check.
                 Me.Close()
+                Return
             End If
 
             GridHelper.SetColumnLayoutValue("Musteriad", "Musteriler", columnLayout)
@@ -214,7 +219,6 @@ Public NotInheritable Class RecordListForm5
             deletedIds.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(selectSql, "")
 
-        Catch
         Finally
             ' Closed in Finally so a failed query does not leave the wait form open.
             SplashScreenManager.CloseForm(False)
@@ -229,7 +233,8 @@ Public NotInheritable Class RecordListForm5
             LoadData()
             DataView.FocusedRowHandle = focusedHandle
             DataView.MakeRowVisible(DataView.FocusedRowHandle)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub ' YENİLE
 
