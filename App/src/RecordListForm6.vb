@@ -36,6 +36,11 @@ Public NotInheritable Class RecordListForm6
         Else
             AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         End If
+        If _DeleteActionVisible = True Then
+            DeleteItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        Else
+            DeleteItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        End If
     End Sub
 
 #Region "Variables"
@@ -64,6 +69,7 @@ Public NotInheritable Class RecordListForm6
     ''' untouched.
     ''' </summary>
     Dim IsNewRowAdded As Boolean = False
+    Dim SaveFailed As Boolean = False
 #End Region
 
     Private Sub Detail_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -96,7 +102,12 @@ Public NotInheritable Class RecordListForm6
                     ' typed value is not saved.
                     DataGridView.CloseEditor()
                     ' The form is closing, so the grid is saved without being reloaded.
-                    If DataGridView.UpdateCurrentRow() Then Detail_Save(False)
+                    If DataGridView.UpdateCurrentRow() Then
+                        Detail_Save(False)
+                        If SaveFailed Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf Ans = Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the window open with all edits intact.
                     e.Cancel = True
@@ -131,6 +142,7 @@ Public NotInheritable Class RecordListForm6
             If TableSettings.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' Captions must be in TableSettings before ApplyColumnLayout reads them.
@@ -177,9 +189,10 @@ Public NotInheritable Class RecordListForm6
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload drops unsaved grid rows, so their pending-insert list is cleared with them.
-            NewRowsToInsert.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(SelectQueryOperation, CallerVerifier.GetString2(-1144099859))
+            NewRowsToInsert.Clear()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The wait form is closed on every path, including a failed query.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -228,14 +241,17 @@ Public NotInheritable Class RecordListForm6
 
     Private Sub Detail_Save(ByVal LoadData As Boolean)
         Try
+            SaveFailed = True
             ' Disabled for the whole save so a second click cannot start an overlapping save.
             CommitRowItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, DataGridView, ETKTabloAdi, SelectQuery, IDCol, TableSettings, ColumnNames, ColumnDefaultValues, NewRowsToInsert, Nothing, Nothing, False) Then
+                SaveFailed = False
                 ' Set on any successful save, whether it inserted, updated or deleted rows.
                 IsNewRowAdded = True
                 If LoadData Then Detail_GetData()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             CommitRowItem.Enabled = True
         End Try
