@@ -20,6 +20,8 @@ Public NotInheritable Class RecordListForm7
     Dim mfkHideColumnsName As New List(Of String)
     Dim mfkToHideColumnsName As New List(Of String)
     Dim mDelRows As New List(Of String)
+    Dim mAbilitaDelete As Boolean = True
+    Dim mSalvataggioOk As Boolean = False
     Dim RepositoryItemLookUpEdit1 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Public FocusedRowId As Integer
 
@@ -37,6 +39,9 @@ Public NotInheritable Class RecordListForm7
         mWhereRef = whereRef
         If preCaricaRecord = True Then Me.FindItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.FindItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If abilitaNuovoRecord = True Then Me.AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        mAbilitaDelete = abilitaDeleteRecord
+        Me.DeleteItem.Enabled = abilitaDeleteRecord
+        Me.DeleteMenuItem.Enabled = abilitaDeleteRecord
     End Sub
 
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
@@ -58,6 +63,9 @@ Public NotInheritable Class RecordListForm7
                     '+++ Esegue l'Aggiornamento o Insert nel Database dopo il Confirm
                     If GridView.UpdateCurrentRow() = True Then
                         SalvaDati(False)
+                        If Not mSalvataggioOk Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf ris = DialogResult.Cancel Then
                     e.Cancel = True
@@ -126,8 +134,9 @@ Public NotInheritable Class RecordListForm7
             mTable = DataAccess2.GetTableSchema(mNomeTabella)
             If mTable.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Close does not leave this method, so the steps below still run.
+                ' Close does not leave this method, so it returns here.
                 Me.Close()
+                Return
             End If
             ' These values must be in mTable before ApplyColumnLayout reads it.
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144673804), CallerVerifier.GetString2(-1144254436), mTable)
@@ -164,9 +173,10 @@ Public NotInheritable Class RecordListForm7
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload discards deletions queued in mDelRows that were not saved yet.
-            mDelRows.Clear()
             GridControl.DataSource = DataAccess2.FillDataTable(mStr, CallerVerifier.GetString2(-1144099859))
+            mDelRows.Clear()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The wait form is closed even when the query throws.
             SplashScreenManager.CloseForm(False)
@@ -181,6 +191,7 @@ Public NotInheritable Class RecordListForm7
 
     ''' <summary> Pulsante Path: Elimina Record. </summary>
     Private Sub BarEliminaRecordSelezionato_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
+        If Not mAbilitaDelete Then Exit Sub
         Try
             Dim s As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If s = DialogResult.Yes Then
@@ -224,12 +235,15 @@ Public NotInheritable Class RecordListForm7
             ' Disabled during the save so a second click cannot start another one. The Finally
             ' block always re-enables it.
             SaveItem.Enabled = False
+            mSalvataggioOk = False
             If GridHelper.SaveModifiedGridRows(Me, GridView, mNomeTabella, mWhereBase, mKey, mTable, mTableColumnsName, mfkHideColumnsName, mDelRows, Nothing, Nothing, False) Then
+                mSalvataggioOk = True
                 ' Reloads only after a successful save and only when asked to. The close path
                 ' passes False.
                 If ricarica Then Form_LoadDati()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
@@ -259,7 +273,7 @@ Public NotInheritable Class RecordListForm7
     End Sub
     Private Sub mVista_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles GridControl.KeyDown
         ' Same confirmation and queueing as the toolbar delete command.
-        If e.KeyCode = System.Windows.Forms.Keys.Delete Then
+        If e.KeyCode = System.Windows.Forms.Keys.Delete AndAlso mAbilitaDelete Then
             Dim s As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If s = DialogResult.Yes Then
                 GridHelper.CollectAndDeleteSelectedRows(GridView, mDelRows, mKey)
