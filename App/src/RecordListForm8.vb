@@ -214,9 +214,10 @@ Public NotInheritable Class RecordListForm8
             Dim focusedRow As Integer = gridView1.FocusedRowHandle
             DataAccess2.BindGridFromCode(gridControl1, strTabla)
             gridView1.FocusedRowHandle = focusedRow
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            ' The wait form is closed even when the reload fails; errors are swallowed.
+            ' The wait form is closed even when the reload fails; errors are shown to the user.
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -269,8 +270,8 @@ Public NotInheritable Class RecordListForm8
                 Dim drLote As DataRow
                 ' With no selected rows the loop is skipped and an empty list is still passed on.
                 For i = 0 To gridView1.SelectedRowsCount - 1
-                    ' A selected group row yields no DataRow, so Item throws. The empty Catch
-                    ' below then ends the action before any script runs.
+                    ' A selected group row yields no DataRow, so Item throws. The Catch below
+                    ' then shows the error and ends the action before any script runs.
                     drLote = gridView1.GetDataRow(gridView1.GetSelectedRows()(i))
                     ' Each entry is the Codigo text with every single quote doubled and one quote
                     ' appended. For example, AB'C becomes AB''C'.
@@ -283,7 +284,7 @@ Public NotInheritable Class RecordListForm8
                 End If
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
