@@ -46,15 +46,15 @@ Public NotInheritable Class RecordListForm9
         luGroup = iuGroup
         FilterID = KeyValue
         If RowBaru Then
-            FindPanelItem.Visibility = BarItemVisibility.Always
+            AddItem.Visibility = BarItemVisibility.Always
         Else
-            FindPanelItem.Visibility = BarItemVisibility.Never
+            AddItem.Visibility = BarItemVisibility.Never
         End If
 
         If RowDelete Then
-            AutoFilterItem.Visibility = BarItemVisibility.Always
+            DeleteItem.Visibility = BarItemVisibility.Always
         Else
-            AutoFilterItem.Visibility = BarItemVisibility.Never
+            DeleteItem.Visibility = BarItemVisibility.Never
         End If
 
     End Sub
@@ -71,7 +71,7 @@ Public NotInheritable Class RecordListForm9
                 ' The count taken after the first load is the baseline; only a larger row count,
                 ' with an invalid lookup value, makes this assign a new value.
                 If GridHelper.ValidateLookUpEdit(luGroup, String.Empty, False, False) = False And GridView.DataRowCount > xy Then
-                    luGroup.EditValue = DataAccess2.ExecuteScalarInt("select " & kolomValue & " from " & MenuId)
+                    luGroup.EditValue = DataAccess2.ExecuteScalarInt("select max(" & kolomValue & ") from " & MenuId)
                 End If
             End If
 
@@ -179,11 +179,12 @@ Public NotInheritable Class RecordListForm9
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
+            DataGrid.DataSource = DataAccess2.FillDataTable(strQuery, "Person_backup")
+
             ' A reload replaces all rows, so keys gathered for deletion are dropped as well.
             clProsesData.Clear()
-
-            DataGrid.DataSource = DataAccess2.FillDataTable(strQuery, "Person_backup")
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Runs even when loading fails, so the wait form never stays open; the grid then keeps
             ' its previous data source.
