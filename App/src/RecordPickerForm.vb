@@ -92,7 +92,11 @@ Public Class RecordPickerForm
                     ' if the row passes ValidateRow, and it does not reload because the form is
                     ' closing.
                     GridView1.CloseEditor()
+                    Dim wasUpdated As Boolean = _updatedId
+                    _updatedId = False
                     If GridView1.UpdateCurrentRow() Then CheckConns(False)
+                    If Not _updatedId Then e.Cancel = True
+                    _updatedId = _updatedId Or wasUpdated
                 ElseIf button = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -134,6 +138,7 @@ Public Class RecordPickerForm
             If moCom.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Недостаточно прав для доступа к форме!"), TranslationModule.Translate("Отказ СИСТЕМЫ БЕЗОПАСНОСТИ!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("БанкПунктПриема", "NameId", moCom)
             GridHelper.SetColumnLayoutValue("НомерПункта", "NumberId", moCom)
@@ -178,9 +183,10 @@ Public Class RecordPickerForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload discards queued deletions, because the removed rows come back from the
             ' table.
-            _sColsDeleted.Clear()
             GridControl1.DataSource = DataAccess2.FillDataTable(_mSqlStr, "")
-        Catch
+            _sColsDeleted.Clear()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The wait form is closed even when the fill throws.
             SplashScreenManager.CloseForm(False)
@@ -243,7 +249,8 @@ Public Class RecordPickerForm
             _updatedId = True
             ' обновляем форму
             If _isRfrs Then RefreshForm()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             bClose.Enabled = True
         End Try
