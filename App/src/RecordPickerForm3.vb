@@ -309,6 +309,8 @@ Public NotInheritable Class RecordPickerForm3
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(Me.RecordsGrid, Me._table)
         Catch ex As System.Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -391,11 +393,14 @@ Public NotInheritable Class RecordPickerForm3
         Try
 
             Dim _text = String.Empty
+            Dim g_selezionato = Me.RecordsView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144258481))
             For i As Integer = 0 To Me.RecordsView.DataRowCount - 1
-                _text += Me.RecordsView.GetRowCellValue(i, CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144066343)
+                If Me.RecordsView.GetRowCellValue(i, g_selezionato) = True Then
+                    _text += Me.RecordsView.GetRowCellValue(i, CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144066343)
+                End If
             Next
             If _text.Length > 0 Then _text = _text.Substring(0, _text.Length - 1)
-            Me.RowCountItem.Caption = Me.RecordsView.DataRowCount.ToString
+            CountSelected(-1, False)
             Return _text
         Catch ex As Exception
             Return String.Empty
