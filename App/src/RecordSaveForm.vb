@@ -41,6 +41,7 @@ Public Class RecordSaveForm
                 Dim myCommandS As New SqlCommand
                 If myconnS.State = ConnectionState.Closed Then myconnS.Open()
                 Dim tranS As SqlTransaction
+                Dim committedS As Boolean = False
                 tranS = myconnS.BeginTransaction(IsolationLevel.ReadCommitted)
                 myCommandS.Connection = myconnS : myCommandS.Transaction = tranS
                 Try
@@ -72,11 +73,12 @@ Public Class RecordSaveForm
                     ' Commit happens only after every statement has succeeded, so any failure
                     ' rolls back the whole save.
                     tranS.Commit()
+                    committedS = True
                     GridHelper.ShowWarningNotice(String.Empty)
                     ' The record is opened only after commit, so it loads the committed row.
                     FormLauncher.OpenGridData(Me, createdId, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, FormIslemleri.GetResString(1497), True)
                 Catch ex As Exception
-                    tranS.Rollback()
+                    If Not committedS Then tranS.Rollback()
                     DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     myconnS.Close()
@@ -86,6 +88,7 @@ Public Class RecordSaveForm
                 Dim myCommand As New OleDbCommand
                 If myconn.State = ConnectionState.Closed Then myconn.Open()
                 Dim trans As OleDbTransaction
+                Dim committed As Boolean = False
                 ' No isolation level is given here, so the provider default applies.
                 trans = myconn.BeginTransaction()
                 myCommand.Connection = myconn : myCommand.Transaction = trans
@@ -110,10 +113,11 @@ Public Class RecordSaveForm
                         End If
                     End If
                     trans.Commit()
+                    committed = True
                     GridHelper.ShowWarningNotice(String.Empty)
                     FormLauncher.OpenGridData(Me, createdId, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, FormIslemleri.GetResString(1497), True)
                 Catch ex As Exception
-                    trans.Rollback()
+                    If Not committed Then trans.Rollback()
                     DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     myconn.Close()
