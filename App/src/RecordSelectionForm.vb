@@ -75,8 +75,11 @@ Public Class RecordSelectionForm
                 End If
 
             End If
-        Catch
-
+        Catch ex As Exception
+            PreviewButton.Text = TranslationModule.Translate("Category") & ": -"
+            PreviewButton.Tag = String.Empty
+            PreviewButton.TabIndex = 0
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -230,7 +233,7 @@ Public Class RecordSelectionForm
 
             search_owner.Tag = "SELECT cusowner_id_pk AS id, cusowner_name AS Owner FROM " & DataAccess.DefaultBackgroundPath _
                 & ".dbo.ms_customer_owner o INNER JOIN " & DataAccess.DefaultBackgroundPath & " " _
-                & DataAccess.BuildQualifiedPath("ms_owner_group", "g") & " ON g.group_id_pk = o.group_idx_fk ORDER BY '" & str_mode & "'"
+                & DataAccess.BuildQualifiedPath("ms_owner_group", "g") & " ON g.group_id_pk = o.group_idx_fk ORDER BY Owner"
 
             GridHelper.BindSearchLookUpFromQuery(search_owner, search_owner.View, search_owner.Tag, "id", "Owner", String.Empty, True)
 
@@ -336,10 +339,9 @@ Public Class RecordSelectionForm
                 & DataAccess.BuildQualifiedPath("cat_is_active", "ms_category_log") & "', " _
                 & IIf(PreviewButton.TabIndex = 0, _
                     "'SELECT cat_id_pk FROM " & DataAccess.AppDataFolderName & ".dbo.ms_category_log WHERE " & DataAccess.BuildQualifiedPath("cat_idx_fk", "ms_category_log") & " " _
-                        & IIf(Not TagCheck.Checked, String.Empty, " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_idx_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_is_active", "ms_category_log") & " = 1") _
+                        & IIf(Not TagCheck.Checked, " IS NOT NULL", " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_idx_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_is_active", "ms_category_log") & " = 1") _
                         & "'", _
-                    "'" & PreviewButton.Tag & "'" _
-                        & IIf(Not TagCheck.Checked, String.Empty, " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_idx_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_is_active", "ms_category_log") & " = 1")) _
+                    "'" & PreviewButton.Tag & "'") _
                 & ", 0"
         Else
             Return "EXEC cek_outstanding_ar_by_category '" & MainMenuHelper.EditionName & "', '" _
@@ -349,8 +351,7 @@ Public Class RecordSelectionForm
                     "'SELECT cat_id_pk FROM " & DataAccess.AppDataFolderName & ".dbo.ms_category_log WHERE cat_idx_fk = " & LookupEdit.EditValue & " AND " & DataAccess.BuildQualifiedPath("cat_parent_fk", "ms_category_log") & " " _
                         & IIf(Not TagCheck.Checked, String.Empty, " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_parent_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_active", "ms_category_log") & " = 1") _
                         & "'", _
-                    "'" & LookupEdit.EditValue & "'" & ", '" & PreviewButton.Tag & "'" _
-                        & IIf(Not TagCheck.Checked, String.Empty, " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_parent_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_active", "ms_category_log") & " = 1")) _
+                    "'" & LookupEdit.EditValue & "'" & ", '" & PreviewButton.Tag & "'") _
                 & ", 0"
         End If
     End Function
@@ -359,6 +360,7 @@ Public Class RecordSelectionForm
         Dim pageSelector As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, PreviewButton, TranslationModule.Translate("Category"))
         AddOwnedForm(pageSelector)
         pageSelector.ShowDialog()
+        pageSelector.Dispose()
     End Sub
 
     Private Sub BrowseButton_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
@@ -381,8 +383,8 @@ Public Class RecordSelectionForm
 
                 DataView.SetRowCellValue(e.RowHandle, "journal1_cd", total)
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
