@@ -66,7 +66,7 @@ Public NotInheritable Class RecordUploadForm
                 ProgressBar.Properties.Minimum = 0
 
                 ProgressBar.EditValue = 0
-                Dim clienteHttp As HttpClient = New HttpClient()
+                Using clienteHttp As HttpClient = New HttpClient()
                 Dim Parameter = HttpUtility.ParseQueryString(String.Empty)
                 ' Default headers go with every POST made by this client.
                 clienteHttp.DefaultRequestHeaders.Add("instanceid", DataImporter.ApiKey)
@@ -134,12 +134,15 @@ Public NotInheritable Class RecordUploadForm
                         GridView.SetRowCellValue(GridView.FocusedRowHandle, "Número de Telefone", item("Nº") & " - ERRO AO ENVIAR: " & resp_.ToString)
                     End If
 
+                    resp_.Dispose()
+
                     ' The new row is committed so that the next AddNewRow starts a fresh row.
                     GridView.CloseEditor()
                     GridView.UpdateCurrentRow()
                     Application.DoEvents()
 
                 Next
+                End Using
 
                 If Not ServiceRegistry.GetSlot12() Is Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
                 Me.Refresh()
@@ -207,9 +210,10 @@ Public NotInheritable Class RecordUploadForm
     Private Sub ExportarParaExcel(sender As Object, e As EventArgs) Handles ExportXlsMenuItem.Click
         Try
             Dim arquivoXLS As String = AppHelper.ShowSaveFileDialog("Excel files (*.xlsx)|*.xlsx", String.Empty)
+            If arquivoXLS.Length = 0 Then Exit Sub
             GridView.ExportToXls(arquivoXLS)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert("ERRO AO TENTAR EXPORTAR O ARQUIVO : " & ex.Message.ToString, 10000)
         End Try
     End Sub
 
