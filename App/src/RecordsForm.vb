@@ -78,6 +78,9 @@ Public NotInheritable Class RecordsForm
                     If DataView.UpdateCurrentRow() Then
                         ' No requery here, because the form is closing.
                         SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, editedList) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf kuda = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No closes it and drops the pending edits.
@@ -159,6 +162,7 @@ Public NotInheritable Class RecordsForm
             editedList.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(strSQL, "正在读取请稍后。" & vbNewLine & vbNewLine & "正在导入表格")
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The splash is always closed. If the fill throws, the grid keeps its previous
             ' DataSource.
@@ -220,6 +224,7 @@ Public NotInheritable Class RecordsForm
                 If autoRequery Then QueryMainGrid()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.SaveItem.Enabled = True
         End Try
