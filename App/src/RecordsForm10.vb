@@ -69,6 +69,9 @@ Public Class RecordsForm10
                     If DataView.UpdateCurrentRow Then
                         ' False skips the reload because the form is closing anyway.
                         SaveGridData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, gridFields) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = 2 Then
                     e.Cancel = True
@@ -131,6 +134,7 @@ Public Class RecordsForm10
             If xtraGridFields.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             ' These layout values are written into xtraGridFields before ApplyColumnLayout reads
@@ -204,7 +208,7 @@ Public Class RecordsForm10
             Call fillRepositoryItemLookUpEdit()
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
 
@@ -297,7 +301,7 @@ Public Class RecordsForm10
             End If
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
