@@ -26,6 +26,7 @@ Public NotInheritable Class RecordsForm11
     Dim _idxPurchase As Integer = 0
 
     Dim _result As Boolean = False
+    Dim _saved As Boolean = False
     Dim _batal As Boolean = False
 
     Dim _rButtonEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
@@ -105,6 +106,9 @@ Public NotInheritable Class RecordsForm11
                         If DataView.UpdateCurrentRow Then
                             ' No refresh here because the form is closing.
                             SaveData(False)
+                            If Not _saved Then e.Cancel = True
+                        Else
+                            e.Cancel = True
                         End If
                     ElseIf dr = vbCancel Then
                         ' Cancel keeps the form open with the edits still in the grid.
@@ -165,6 +169,7 @@ Public NotInheritable Class RecordsForm11
             If _tipe.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Bantuan tidak ditemukan. Silahkan mengajukan pembuatan bantuan pada menu >> BROADCAST"), TranslationModule.Translate("Informasi akses"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
             ' Column captions and layout go into _tipe before ApplyColumnLayout reads them, so
             ' _tipe must already be loaded.
@@ -217,6 +222,7 @@ Public NotInheritable Class RecordsForm11
             _tabel_detail_po.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(_data_po, "-1121709679")
         Catch ex As Exception
+            GridHelper.ShowTimedAlert("Terjadi kesalahan pada memuat data " + ex.Message.ToString, 10000)
         Finally
             ' The wait form is closed in Finally, so it never stays up when the fill fails.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -275,13 +281,16 @@ Public NotInheritable Class RecordsForm11
             ' Disabled while saving so a second click cannot start another save. Finally
             ' re-enables it even when the save fails.
             SaveItem.Enabled = False
+            _saved = False
             If GridHelper.SaveModifiedGridRows(Me, DataView, _idx, _where_tabel, _kode, _tipe, _detail_po, _list_id_detail, _tabel_detail_po, Nothing, Nothing, False) Then
                 _result = True
+                _saved = True
                 If refresh Then
                     munculData()
                 End If
             End If
         Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Terjadi kesalahan pada simpan data ") + ex.Message.ToString, TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveItem.Enabled = True
         End Try
