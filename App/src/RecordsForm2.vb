@@ -167,6 +167,7 @@ Public NotInheritable Class RecordsForm2
             If RecordUtente.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             Me.DateEditItem.EditValue = AppHelper.GetTodayShortDate()
@@ -274,16 +275,14 @@ Public NotInheritable Class RecordsForm2
     End Sub
 
     Private Function MyGriPrint() As List(Of Integer)
-        Dim cn As Integer
         Try
 
             Dim dr As DataRow
             Dim retval As New List(Of Integer)
-            For cn = 0 To MainView.DataRowCount - 1
-                dr = MainView.GetDataRow(cn)
+            For Each dr In CType(Grid.DataSource, DataTable).Rows
                 If dr.RowState = DataRowState.Unchanged Then
                 ElseIf dr.RowState = DataRowState.Modified Then
-                    retval.Add(AppHelper.ToInt32Safe(MainView.GetRowCellValue(cn, MainView.Columns.Item(CallerVerifier.GetString2(-1144101327)))))
+                    retval.Add(AppHelper.ToInt32Safe(dr(CallerVerifier.GetString2(-1144101327))))
                 End If
             Next
             Return retval
@@ -312,25 +311,23 @@ Public NotInheritable Class RecordsForm2
     End Sub
 
     Private Function AggiungiSqlModifiche() As Boolean
-        Dim cn As Integer
         Try
             Dim dr As DataRow
             Dim prezzo, iva, importo, totale As Decimal
             Dim id As Integer
             Dim lettura, letturaPrecedente As Decimal
             Dim data As String
-            For cn = 0 To MainView.DataRowCount - 1
-                dr = MainView.GetDataRow(cn)
+            For Each dr In CType(Grid.DataSource, DataTable).Rows
                 If dr.RowState = DataRowState.Unchanged Then
                 ElseIf dr.RowState = DataRowState.Modified Then
-                    id = CInt(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))))
-                    lettura = CDec(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144148102))))
-                    letturaPrecedente = CDec(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144148107))))
-                    data = CStr(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144148117))))
-                    prezzo = CDec(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144682745))))
-                    iva = CDec(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144682729))))
-                    importo = CDec(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144682272))))
-                    totale = CDec(MainView.GetRowCellValue(cn, MainView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144682256))))
+                    id = CInt(dr(CallerVerifier.GetString2(-1144101327)))
+                    lettura = CDec(dr(CallerVerifier.GetString2(-1144148102)))
+                    letturaPrecedente = CDec(dr(CallerVerifier.GetString2(-1144148107)))
+                    data = CStr(dr(CallerVerifier.GetString2(-1144148117)))
+                    prezzo = CDec(dr(CallerVerifier.GetString2(-1144682745)))
+                    iva = CDec(dr(CallerVerifier.GetString2(-1144682729)))
+                    importo = CDec(dr(CallerVerifier.GetString2(-1144682272)))
+                    totale = CDec(dr(CallerVerifier.GetString2(-1144682256)))
                     ListaSql.Add(CallerVerifier.GetString2(-1144251236) & ParametroGenerale & CallerVerifier.GetString2(-1144682168) & DataAccess.LogFolderName & AppHelper.SwapDayMonthFormat(data) & DataAccess.LogFolderName & CallerVerifier.GetString2(-1144154955) & AppHelper.NormalizeDecimalPoint(CStr(lettura)) & CallerVerifier.GetString2(-1144682153) & AppHelper.NormalizeDecimalPoint(CStr(letturaPrecedente)) & CallerVerifier.GetString2(-1144155032) & AppHelper.NormalizeDecimalPoint(CStr(prezzo)) & CallerVerifier.GetString2(-1144155021) & AppHelper.NormalizeDecimalPoint(CStr(iva)) & CallerVerifier.GetString2(-1144155072) & AppHelper.NormalizeDecimalPoint(CStr(importo)) & CallerVerifier.GetString2(-1144155052) & AppHelper.NormalizeDecimalPoint(CStr(totale)) & CallerVerifier.GetString2(-1144132016) & CStr(id) & CallerVerifier.GetString2(-1144100262))
                 End If
             Next
@@ -354,7 +351,10 @@ Public NotInheritable Class RecordsForm2
             RecordSelezionati.Clear()
             RecordSelezionati = MyGriPrint()
             AggiungiSqlIniziale()
-            AggiungiSqlModifiche()
+            If Not AggiungiSqlModifiche() Then
+                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144506763), 10000)
+                Exit Sub
+            End If
             AggiungiSqlFinale()
             If DataAccess2.RunScriptsWithProgressAndSql(Me, ListaSql, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                 If ricarica Then
