@@ -120,6 +120,9 @@ Public NotInheritable Class RecordsForm3
                         ' nothing is saved until the required cells are filled.
                         If Me.MainView.UpdateCurrentRow Then
                             Me.procedura_riepilogo(False)
+                            e.Cancel = GridHelper.HasPendingChangesOrDeletions(Me.MainView, indici_modificati)
+                        Else
+                            e.Cancel = True
                         End If
                     Case vbCancel
                         e.Cancel = True
@@ -212,6 +215,7 @@ Public NotInheritable Class RecordsForm3
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
                                                            MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144597757), CallerVerifier.GetString2(-1144887115), Tabella_mysql_clients)
@@ -282,7 +286,7 @@ Public NotInheritable Class RecordsForm3
             DataGrid.DataSource = DataAccess2.FillDataTable(clientsDB_connection_string, CallerVerifier.GetString2(-1144099859))
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert("Errore caricamento dati: " & ex.Message.ToString, 10000)
         Finally
             ' The wait form closes even when loading fails. In that case DataSource keeps its
             ' previous table, because the assignment never ran.
@@ -351,6 +355,7 @@ Public NotInheritable Class RecordsForm3
             End If
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert("Errore salvataggio dati: " & ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
