@@ -55,7 +55,7 @@ Public NotInheritable Class RecordsForm4
 
     Private Sub frmTemplate_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' Set only when access is refused in Load; the Close call there must not raise the
+            ' Set only when Load closes the form early; the Close call there must not raise the
             ' unsaved-changes prompt.
             If vInit Then Exit Sub
             If GridHelper.HasPendingChangesOrDeletions(GridViewValue, masterIds) Then
@@ -76,6 +76,7 @@ Public NotInheritable Class RecordsForm4
                     If GridViewValue.UpdateCurrentRow Then
                         ' False skips the reload, since the form is closing anyway.
                         UpdateData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridViewValue, masterIds) Then e.Cancel = True
                     End If
                 ElseIf apswer = DialogResult.Cancel Then
                     e.Cancel = True
@@ -92,7 +93,7 @@ Public NotInheritable Class RecordsForm4
             GridHelper.BindRepositoryLookUpFromFile(lookItem, CStr(lookItem.Tag), "mblagh_status_id", "mblagh_status_TEXT", "", False, 14)
             DataGrid.RepositoryItems.Add(lookItem)
             GridViewValue.Columns("mblagh_status_Id").ColumnEdit = lookItem
-            GridViewValue.Columns("mblagh_status_id").Visible = False
+            GridViewValue.Columns("mblagh_status_id").Visible = True
             GridViewValue.Columns("mblagh_status_eidt").Width = 120
             GridViewValue.Columns("mblagh_status_Id").Width = 70
         Catch
@@ -115,7 +116,9 @@ Public NotInheritable Class RecordsForm4
             ' No fields means the schema for uid could not be read.
             If rp.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("هناك خطأ في قراءة ملف التهيئة"), TranslationModule.Translate("تنبيه"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+                vInit = True
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("mblagh_status_eidt", "Mq_x", rp)
             GridHelper.SetColumnLayoutValue("mblagh_status_Id", "mblagh_status_TEXT", rp)
@@ -124,6 +127,7 @@ Public NotInheritable Class RecordsForm4
             StatusId = "mblagh_status_id"
             defaultSql = DataAccess.JoinNonEmpty(changeStatus, blgStatus, StatusId)
             initData()
+            If DataGrid.DataSource Is Nothing Then Exit Sub
             GridHelper.ApplyColumnLayout(GridViewValue, rp, baseObjects)
             ' These lists are sized from baseObjects, so this must run after ApplyColumnLayout
             ' fills it.
@@ -155,7 +159,9 @@ Public NotInheritable Class RecordsForm4
             ' Deleted ids from the previous load must not carry over to the new data.
             masterIds.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(defaultSql, "blgStatus")
-        Catch
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("تنبيه"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -222,7 +228,8 @@ Public NotInheritable Class RecordsForm4
                     initData()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("تنبيه"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             SaveButton.Enabled = True
         End Try
