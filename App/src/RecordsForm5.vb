@@ -72,7 +72,9 @@ Public NotInheritable Class RecordsForm5
             Me.columnLists = DataAccess2.GetTableSchema(configTableName)
             If Me.columnLists.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                closeWithoutPrompt = True
                 Me.Close()
+                Exit Sub
             End If
 
             ' These values are stored on columnLists, which ApplyColumnLayout reads later. They
@@ -169,15 +171,16 @@ Public NotInheritable Class RecordsForm5
 
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            ' A reload discards the record of earlier edits and deletions, so the close prompt
-            ' only reflects changes made after this load.
-            Me.changedKeys.Clear()
-
             ' If FillDataTable throws, this assignment is skipped and the grid keeps its previous
             ' DataSource.
             Me.DataGrid.DataSource = DataAccess2.FillDataTable(Me.selectSql, CallerVerifier.GetString2(-1144099859))
 
+            ' A reload discards the record of earlier edits and deletions, so the close prompt
+            ' only reflects changes made after this load.
+            Me.changedKeys.Clear()
+
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
             Me.isLoading = False
@@ -248,6 +251,7 @@ Public NotInheritable Class RecordsForm5
         Try
             GridHelper.SaveModifiedGridRows(Me, Me.DataView, Me.configTableName, Me.selectSql, Me.keyField, Me.columnLists, Me.visibleColumns, Me.extraValues, Me.changedKeys, Nothing, Nothing, False)
         Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -375,7 +379,10 @@ Public NotInheritable Class RecordsForm5
                 Dim xm As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If xm = DialogResult.Yes Then
                     Me.DataView.CloseEditor()
-                    If Me.DataView.UpdateCurrentRow Then Me.SaveChanges(False)
+                    If Me.DataView.UpdateCurrentRow Then
+                        Me.SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.changedKeys) Then e.Cancel = True
+                    End If
                 ElseIf xm = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
