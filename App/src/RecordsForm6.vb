@@ -321,7 +321,8 @@ Public NotInheritable Class RecordsForm6
             ' or count, a different record can end up focused.
             GridView.FocusedRowHandle = NewFocusedRowHandle
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("ErrorPopulationGrid " & ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
