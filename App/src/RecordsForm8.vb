@@ -83,6 +83,8 @@ Public NotInheritable Class RecordsForm8
                     If DataView.UpdateCurrentRow() Then
                         ' No reload here because the window is closing.
                         FormUpdate(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
@@ -121,6 +123,7 @@ Public NotInheritable Class RecordsForm8
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144149713), CallerVerifier.GetString2(-1144149968), columnLists)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144227334), CallerVerifier.GetString2(-1142506915), columnLists)
