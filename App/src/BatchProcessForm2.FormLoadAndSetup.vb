@@ -315,7 +315,7 @@ Partial Public NotInheritable Class BatchProcessForm2
 
     Private Sub UpdateToolbarVisibility()
         Try
-            ToolbarButtonEight.Visibility = CType(Not _autoNumberNewRows, BarItemVisibility)
+            ToolbarButtonEight.Visibility = If(Not _autoNumberNewRows, BarItemVisibility.Always, BarItemVisibility.Never)
             SecondaryBar.Visible = Not _autoNumberNewRows
             ' The navigation items depend on having a linked grid or a detail view to move
             ' through.
@@ -332,12 +332,12 @@ Partial Public NotInheritable Class BatchProcessForm2
     ''' Gives the four buttons and both status items one setting so they always change as a group.
     ''' </summary>
     Private Sub SetToolbarItemsVisible(ByVal visible As Boolean)
-        ToolbarButtonOne.Visibility = CType(visible, BarItemVisibility)
-        ToolbarButtonTwo.Visibility = CType(visible, BarItemVisibility)
-        ToolbarButtonThree.Visibility = CType(visible, BarItemVisibility)
-        ToolbarButtonFour.Visibility = CType(visible, BarItemVisibility)
-        StatusLabelTwo.Visibility = CType(visible, BarItemVisibility)
-        StatusLabelThree.Visibility = CType(visible, BarItemVisibility)
+        ToolbarButtonOne.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        ToolbarButtonTwo.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        ToolbarButtonThree.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        ToolbarButtonFour.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        StatusLabelTwo.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        StatusLabelThree.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
     End Sub
 
     ''' <summary>
