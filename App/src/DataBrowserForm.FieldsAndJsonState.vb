@@ -7,14 +7,13 @@ Partial Class DataBrowserForm
     Private _tableName As String
 
     Private Sub SetBarItemsVisibility(aa As Boolean)
-        ' All six bar items get one shared visibility, converted directly from the Boolean
-        ' argument.
-        PrimaryBarButton.Visibility = CType(aa, DevExpress.XtraBars.BarItemVisibility)
-        SecondaryBarButton.Visibility = CType(aa, DevExpress.XtraBars.BarItemVisibility)
-        TertiaryBarButton.Visibility = CType(aa, DevExpress.XtraBars.BarItemVisibility)
-        QuaternaryBarButton.Visibility = CType(aa, DevExpress.XtraBars.BarItemVisibility)
-        StatusStaticItemTwo.Visibility = CType(aa, DevExpress.XtraBars.BarItemVisibility)
-        QuinaryBarButton.Visibility = CType(aa, DevExpress.XtraBars.BarItemVisibility)
+        ' All six bar items get one shared visibility: Always for True, Never for False.
+        PrimaryBarButton.Visibility = If(aa, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        SecondaryBarButton.Visibility = If(aa, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        TertiaryBarButton.Visibility = If(aa, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        QuaternaryBarButton.Visibility = If(aa, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        StatusStaticItemTwo.Visibility = If(aa, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        QuinaryBarButton.Visibility = If(aa, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
     End Sub
 
     Private Sub ClearFields()
