@@ -9,12 +9,12 @@ Partial Public NotInheritable Class DataEntryForm2
     ''' Shows or hides the four buttons and two status items together.
     ''' </summary>
     Private Sub SetBarItemsVisible(ByVal visible As Boolean)
-        ButtonItem1.Visibility = CType(visible, BarItemVisibility)
-        ButtonItem2.Visibility = CType(visible, BarItemVisibility)
-        ButtonItem3.Visibility = CType(visible, BarItemVisibility)
-        ButtonItem4.Visibility = CType(visible, BarItemVisibility)
-        StatusItem2.Visibility = CType(visible, BarItemVisibility)
-        StatusItem3.Visibility = CType(visible, BarItemVisibility)
+        ButtonItem1.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        ButtonItem2.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        ButtonItem3.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        ButtonItem4.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        StatusItem2.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        StatusItem3.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
     End Sub
     ''' <summary>
     ''' Brings every field back to its blank state. Lookups get DBNull so nothing is selected,
