@@ -498,7 +498,7 @@ Partial Public NotInheritable Class DataEntryForm2
     ''' <remarks></remarks>
     Private Sub UpdateVisibility()
         Try
-            ButtonItem8.Visibility = CType(CInt(Not ForceSync), BarItemVisibility)
+            ButtonItem8.Visibility = If(Not ForceSync, BarItemVisibility.Always, BarItemVisibility.Never)
             ' SecondBar is hidden whenever ForceSync is set.
             SecondBar.Visible = Not ForceSync
             ' Bar items are hidden only when both _grid and _gridView are Nothing.
