@@ -419,7 +419,7 @@ Partial Public NotInheritable Class DataEntryForm5
     ''' </summary>
     Private Sub ApplyModeVisibility()
         Try
-            Me.EighthBarButton.Visibility = CType(CInt(Not Me.IsNewRecord), BarItemVisibility)
+            Me.EighthBarButton.Visibility = If(Not Me.IsNewRecord, BarItemVisibility.Always, BarItemVisibility.Never)
             Me.SecondaryBar.Visible = Not Me.IsNewRecord
             If (Me.MainGrid Is Nothing And Me._gridView Is Nothing) Then
                 Me.SetNavigationVisible(False)
@@ -434,11 +434,11 @@ Partial Public NotInheritable Class DataEntryForm5
     ''' Shows or hides the four navigation buttons and the two position labels together.
     ''' </summary>
     Private Sub SetNavigationVisible(ByVal visible As Boolean)
-        Me.FirstBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        Me.SecondBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        Me.ThirdBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        Me.FourthBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        Me.FirstStaticItem.Visibility = CType(CInt(visible), BarItemVisibility)
-        Me.SecondStaticItem.Visibility = CType(CInt(visible), BarItemVisibility)
+        Me.FirstBarButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        Me.SecondBarButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        Me.ThirdBarButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        Me.FourthBarButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        Me.FirstStaticItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        Me.SecondStaticItem.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
     End Sub
 End Class
