@@ -208,9 +208,7 @@ Partial Public NotInheritable Class FilterForm
 
     Private Sub ApplyModeVisibility()
         Try
-            ' VB converts True to -1 and False to 0, and the integer is cast directly to the enum
-            ' value.
-            SeventhBarButton.Visibility = CType(CInt(Not _isNewRecord), DevExpress.XtraBars.BarItemVisibility)
+            SeventhBarButton.Visibility = If(Not _isNewRecord, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
             SecondaryBar.Visible = IIf(_isNewRecord, False, True)
 
             ' The grid buttons and counters are hidden only when neither a grid control nor a grid
@@ -225,13 +223,12 @@ Partial Public NotInheritable Class FilterForm
     End Sub
 
     Private Sub SetBarsVisible(ByVal Gorunum As Boolean)
-        ' Gorunum converts the same way: True gives -1 and False gives 0.
-        FirstBarButton.Visibility = CType(CInt(Gorunum), DevExpress.XtraBars.BarItemVisibility)
-        SecondBarButton.Visibility = CType(CInt(Gorunum), DevExpress.XtraBars.BarItemVisibility)
-        ThirdBarButton.Visibility = CType(CInt(Gorunum), DevExpress.XtraBars.BarItemVisibility)
-        FourthBarButton.Visibility = CType(CInt(Gorunum), DevExpress.XtraBars.BarItemVisibility)
-        SecondStaticItem.Visibility = CType(CInt(Gorunum), DevExpress.XtraBars.BarItemVisibility)
-        ThirdStaticItem.Visibility = CType(CInt(Gorunum), DevExpress.XtraBars.BarItemVisibility)
+        FirstBarButton.Visibility = If(Gorunum, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        SecondBarButton.Visibility = If(Gorunum, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        ThirdBarButton.Visibility = If(Gorunum, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        FourthBarButton.Visibility = If(Gorunum, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        SecondStaticItem.Visibility = If(Gorunum, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+        ThirdStaticItem.Visibility = If(Gorunum, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
     End Sub
 
     ''' <summary>
