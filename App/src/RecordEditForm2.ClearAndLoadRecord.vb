@@ -107,7 +107,7 @@ Partial Public NotInheritable Class RecordEditForm2
 
     Private Sub UpdateBarVisibility()
         Try
-            EighthButton.Visibility = CType(CInt(Not _isLocked), BarItemVisibility)
+            EighthButton.Visibility = If(Not _isLocked, BarItemVisibility.Always, BarItemVisibility.Never)
             _bar2.Visible = Not _isLocked
 
             ' The bar items are hidden only when both the grid control and the grid view are
@@ -123,12 +123,12 @@ Partial Public NotInheritable Class RecordEditForm2
     End Sub
 
     Private Sub SetBarItemsVisible(ByVal visible As Boolean)
-        FirstButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        SecondButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        FifthBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        FourthButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        SixthBarButton.Visibility = CType(CInt(visible), BarItemVisibility)
-        StatusItemThree.Visibility = CType(CInt(visible), BarItemVisibility)
+        FirstButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        SecondButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        FifthBarButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        FourthButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        SixthBarButton.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
+        StatusItemThree.Visibility = If(visible, BarItemVisibility.Always, BarItemVisibility.Never)
     End Sub
 
     Private Sub ClearInputs()
