@@ -74,8 +74,9 @@ Public Class RecordGridForm32
                     GridView.CloseEditor()
                     ' refresh is False because the window is closing. UpdateCurrentRow runs
                     ' ValidateRow, so an invalid current row is not saved and the close is
-                    ' cancelled.
+                    ' cancelled. A failed save leaves the changes pending and the window open.
                     If GridView.UpdateCurrentRow() Then SaveChanges(False, True) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, deletedRows) Then e.Cancel = True
 
                 ElseIf result = Windows.Forms.DialogResult.Cancel Then
                     ' Only Cancel stops the close. No closes and discards the changes.
