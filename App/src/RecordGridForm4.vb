@@ -163,15 +163,17 @@ Public Class RecordGridForm4
     End Sub
 
     ''' <summary>
-    ''' Reloading clears degisen, so deletions not yet saved are no longer tracked. Load errors are
-    ''' swallowed, and the splash form is always closed.
+    ''' A successful reload clears degisen, so deletions not yet saved are no longer tracked. Load
+    ''' errors are swallowed, and the splash form is always closed.
     ''' </summary>
     Private Sub LoadRecordGrid()
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            Dim table As DataTable = DataAccess2.FillDataTable(sorguf, "SELECT")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            RecordGrid.DataSource = table
             degisen.Clear()
-
-            RecordGrid.DataSource = DataAccess2.FillDataTable(sorguf, "SELECT")
 
         Catch
         Finally
