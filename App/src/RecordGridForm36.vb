@@ -210,8 +210,11 @@ Public NotInheritable Class RecordGridForm36
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletes are discarded on every load, because their keys refer to rows of the
             ' table being replaced.
+            Dim table As DataTable = DataAccess2.FillDataTable(selectQuery, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            dataGrid.DataSource = table
             deletedKeys.Clear()
-            dataGrid.DataSource = DataAccess2.FillDataTable(selectQuery, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
