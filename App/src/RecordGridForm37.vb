@@ -227,8 +227,11 @@ Public NotInheritable Class RecordGridForm37
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletions belong to the rows being replaced, so they are dropped with every
             ' reload.
+            Dim table As DataTable = DataAccess2.FillDataTable(_sqlSelect, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
             _listRowDelete.Clear()
-            DataGrid.DataSource = DataAccess2.FillDataTable(_sqlSelect, CallerVerifier.GetString2(-1144099859))
 
         Catch
         Finally
