@@ -234,9 +234,11 @@ Public NotInheritable Class RecordGridForm38
 
             ' Pending deletions belong to the previous data table. A reload, including the refresh
             ' button, discards them without asking.
+            Dim table As DataTable = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            gridControl.DataSource = table
             deletedKeys.Clear()
-
-            gridControl.DataSource = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
