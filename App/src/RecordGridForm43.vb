@@ -144,8 +144,11 @@ Public NotInheritable Class RecordGridForm43
             ' The wait form is always closed in Finally, so a failed query cannot leave it on
             ' screen.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            Dim table As DataTable = DataAccess2.FillDataTable(Me.query, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            Me.DataGrid.DataSource = table
             Me.deletedKeys.Clear()
-            Me.DataGrid.DataSource = DataAccess2.FillDataTable(Me.query, CallerVerifier.GetString2(-1144099859))
         Catch
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
