@@ -123,6 +123,7 @@ Partial Public NotInheritable Class RecordGridForm44
                 If dt_Main_Columns.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate("請联络管理员，请注意他们的安全风险。"), TranslationModule.Translate("提醒"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 GridHelper.SetColumnLayoutValue("客戶名稱", "檔案名稱", dt_Main_Columns)
