@@ -247,7 +247,8 @@ Public Class RecordGridForm4
                 guncelleme = True
                 If guncelle Then LoadRecordGrid()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             CommitItem.Enabled = True
         End Try
