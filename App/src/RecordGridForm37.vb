@@ -304,7 +304,8 @@ Public NotInheritable Class RecordGridForm37
                 If autoNew Then LoadGrid()
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
