@@ -236,7 +236,8 @@ Public Class RecordGridForm42
                     CargaDatosGridFiltro()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
