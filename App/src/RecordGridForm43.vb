@@ -208,7 +208,8 @@ Public NotInheritable Class RecordGridForm43
                 ' visible for correction.
                 If reload = True Then Call LoadData()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.SaveItem.Enabled = True
         End Try
