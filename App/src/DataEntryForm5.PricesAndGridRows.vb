@@ -256,12 +256,14 @@ Partial Public NotInheritable Class DataEntryForm5
 
     Private Sub PreviewImageFile(ByVal sender As Object, ByVal e As EventArgs)
         _isDirty = True
+        Dim previousImage As Image = PreviewPicture.Image
         If File.Exists(TotalBox.Text) Then
             ' Image.FromFile keeps the file open for as long as the image is in use.
             PreviewPicture.Image = Image.FromFile(TotalBox.Text)
         Else
             PreviewPicture.Image = Nothing
         End If
+        If previousImage IsNot Nothing Then previousImage.Dispose()
     End Sub
 
     Private Sub AddPrimaryRow(ByVal sender As Object, ByVal e As EventArgs)
