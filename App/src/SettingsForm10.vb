@@ -88,7 +88,9 @@ Public NotInheritable Class SettingsForm10
     End Sub
     Private Sub PathEdit_EditValueChanged(sender As Object, e As System.EventArgs) Handles PathEdit.EditValueChanged
         Try
+            Dim previousImage As Image = Me.Picture.Image
             If File.Exists(Me.PathEdit.Text) Then Me.Picture.Image = Image.FromFile(Me.PathEdit.Text) Else Me.Picture.Image = Nothing
+            If previousImage IsNot Nothing Then previousImage.Dispose()
         Catch
         End Try
     End Sub
