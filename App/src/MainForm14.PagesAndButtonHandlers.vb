@@ -279,12 +279,14 @@ Partial Public NotInheritable Class MainForm14
     End Sub
 
     Private Sub RefreshPreviewImage(sender As Object, e As EventArgs)
+        Dim previousImage As Image = PreviewPicture.Image
         If System.IO.File.Exists(FilterEdit.Text) Then
             ' Image.FromFile keeps the file locked until the image is disposed.
             PreviewPicture.Image = Image.FromFile(FilterEdit.Text)
         Else
             PreviewPicture.Image = Nothing
         End If
+        If previousImage IsNot Nothing Then previousImage.Dispose()
     End Sub
 
     Private Sub LoadRecordFromProcedure(sender As Object, e As EventArgs) Handles GetButton98.Click
