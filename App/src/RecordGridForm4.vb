@@ -49,7 +49,7 @@ Public Class RecordGridForm4
                 GridHelper.RefreshLookUpValue(lupe)
                 ' A new value is pushed into the lookup only when its current value fails
                 ' validation and rows were added since load (kayit is the count taken on load).
-                If GridHelper.ValidateLookUpEdit(lupe, String.Empty, False, False) = False And RecordView.DataRowCount > kayit Then lupe.EditValue = DataAccess2.ExecuteScalarInt("select " + dbadi + " from " + grtb)
+                If GridHelper.ValidateLookUpEdit(lupe, String.Empty, False, False) = False And RecordView.DataRowCount > kayit Then lupe.EditValue = DataAccess2.ExecuteScalarInt("select max(" + dbadi + ") from " + grtb)
 
             End If
 
