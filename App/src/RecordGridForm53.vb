@@ -105,6 +105,8 @@ Public NotInheritable Class RecordGridForm53
                     If GrigliaGridView.UpdateCurrentRow() Then 'Metodo di convalida
                         ' False because the form is closing, so a reload would be wasted.
                         SalvaRowData(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf result = Windows.Forms.DialogResult.Cancel Then
