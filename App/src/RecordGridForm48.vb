@@ -125,12 +125,14 @@ Public NotInheritable Class RecordGridForm48
         If dgr = DialogResult.Yes Then
           ' CloseEditor commits the cell being edited first. Without it, UpdateCurrentRow would
           ' miss the last typed value. If row validation fails, nothing is saved and the form
-          ' still closes.
+          ' stays open.
           GridView.CloseEditor()
           If GridView.UpdateCurrentRow() Then
             ' There is no reload here because the form is closing.
             SaveChanges(False)
             If SaveFailed Then e.Cancel = True
+          Else
+            e.Cancel = True
           End If
         ElseIf dgr = DialogResult.Cancel Then
           ' Cancel keeps the window open with all pending edits and deletions intact.
