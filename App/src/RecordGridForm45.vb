@@ -243,6 +243,7 @@ Public Class RecordGridForm45
             If _DataSourceLocalize.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Manca il campo Column in jxAbilitaDato"), TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("Dal", "Dal", _DataSourceLocalize)
