@@ -185,6 +185,7 @@ Public Class RecordGridForm46
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Requete incorrect"), TranslationModule.Translate("Message Ralviria"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' Captions are recorded in columnLists before ApplyColumnLayout reads them.
