@@ -226,6 +226,7 @@ Public NotInheritable Class RecordGridForm53
             If mycn.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Impossibile leggere la struttura della tabella"), TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("idriga", "Riga", mycn)
