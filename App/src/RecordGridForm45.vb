@@ -324,6 +324,7 @@ Public Class RecordGridForm45
             DataGrid.DataSource = DataAccess2.FillDataTable(_Comando, "")
 
         Catch exc As Exception
+            GridHelper.ShowTimedAlert(exc.Message.ToString, 10000)
         Finally
             ' In Finally so the wait form always closes, even if the fill fails.
             SplashScreenManager.CloseForm(False)
@@ -401,6 +402,7 @@ Public Class RecordGridForm45
             End If
 
         Catch exc As Exception
+            GridHelper.ShowTimedAlert(exc.Message.ToString, 10000)
         Finally
             SaveButton.Enabled = True
 
