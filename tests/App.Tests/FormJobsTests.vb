@@ -280,4 +280,31 @@ Public Class FormJobsTests
             DataAccess.ExportFolderName = savedYear
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordGridForm47StaysOpenWhenTheRowToSaveOnClosingIsRefused()
+        Run("CREATE TABLE Pozycje (Id INTEGER, cp_206 TEXT, IdSlownika INTEGER)")
+        Using form As New RecordGridForm47("Pozycje")
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("cp_206", GetType(String))
+            rows.Columns.Add("IdSlownika", GetType(Integer))
+            rows.Rows.Add(1, "Colours", 4)
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            ' A renamed row, whose dictionary cell is then emptied while the row is in edit: the
+            ' row's check (IdSlownika must be filled) refuses it, so Yes saves nothing.
+            rows.Rows(0)("cp_206") = "Colors"
+            Dim edited = CType(form.GridView.GetRow(0), DataRowView)
+            edited.BeginEdit()
+            edited("IdSlownika") = DBNull.Value
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            Assert.Equal("Colors", form.GridView.GetRowCellValue(0, "cp_206"))
+        End Using
+    End Sub
 End Class
