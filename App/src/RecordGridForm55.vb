@@ -99,10 +99,10 @@ Public Class RecordGridForm55
                 If result = DialogResult.Yes Then
                     ' CloseEditor commits the cell being typed, and UpdateCurrentRow posts the row
                     ' through ValidateRow. If "version" is empty the row fails, nothing is saved,
-                    ' and the form still closes.
+                    ' and the form stays open.
                     mSVD.CloseEditor()
                     ' No reload here, since the form is closing.
-                    If mSVD.UpdateCurrentRow Then UpdateDatabase(False)
+                    If mSVD.UpdateCurrentRow Then UpdateDatabase(False) Else e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -152,6 +152,7 @@ Public Class RecordGridForm55
             If mColumnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("No se pudo obtener la estructura de la tabla."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("version", "Versión", mColumnLists)
