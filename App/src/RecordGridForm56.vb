@@ -67,7 +67,7 @@ Public NotInheritable Class RecordGridForm56
                 Dim answer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = Windows.Forms.DialogResult.Yes Then
                     MainGridView.CloseEditor()
-                    If MainGridView.UpdateCurrentRow() Then SiparisVer(False)
+                    If MainGridView.UpdateCurrentRow() Then SiparisVer(False) Else e.Cancel = True
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True 'Kapama isteği iptal edildi
                 End If
