@@ -111,12 +111,14 @@ Public NotInheritable Class RecordGridForm58
                 Select Case queryB
                     Case MsgBoxResult.Yes
                         RecordView.CloseEditor()
-                        ' If the current row fails validation, nothing is saved and the close
-                        ' still goes ahead.
+                        ' If the current row fails validation, nothing is saved and the form
+                        ' stays open.
                         If RecordView.UpdateCurrentRow Then
                             ' No reload here because the form is closing.
                             SaveData(False)
                             If _saveFailed Then e.Cancel = True
+                        Else
+                            e.Cancel = True
                         End If
                     Case MsgBoxResult.Cancel
                         e.Cancel = True
