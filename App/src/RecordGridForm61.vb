@@ -50,10 +50,9 @@ Public NotInheritable Class RecordGridForm61
                     ' CloseEditor moves the value still in the open cell editor into the row
                     ' first, so a cell the user is still typing in gets saved too.
                     Me.RecordsView.CloseEditor()
-                    ' UpdateCurrentRow runs ValidateRow. If it fails, nothing is saved, and the
-                    ' form still closes because only Cancel sets e.Cancel. The grid is not
-                    ' reloaded, since the form is closing.
-                    If Me.RecordsView.UpdateCurrentRow() Then Me.SaveChanges(False)
+                    ' UpdateCurrentRow runs ValidateRow. If it fails, nothing is saved and the
+                    ' form stays open. The grid is not reloaded, since the form is closing.
+                    If Me.RecordsView.UpdateCurrentRow() Then Me.SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
