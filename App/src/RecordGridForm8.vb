@@ -95,12 +95,14 @@ Public Class RecordGridForm8
             If msg = Windows.Forms.DialogResult.Yes Then
                ' CloseEditor commits the value still in the cell editor. UpdateCurrentRow then
                ' returns False when ValidateRow rejects the row, and in that case nothing is
-               ' saved.
+               ' saved and the form stays open.
                GridView.CloseEditor()
                ' False means the grid is not reloaded after saving, because the form is closing.
                If GridView.UpdateCurrentRow Then
                   UpdateRecord(False)
                   If _saveFailed Then e.Cancel = True
+               Else
+                  e.Cancel = True
                End If
             ElseIf msg = Windows.Forms.DialogResult.Cancel Then
                e.Cancel = True
