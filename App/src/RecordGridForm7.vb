@@ -232,9 +232,8 @@ Public NotInheritable Class RecordGridForm7
             ColumnInfo = DataAccess2.GetTableSchema(TableName)
             If ColumnInfo.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
-                ' Close does not leave this method, so the steps below still run after the
-                ' message.
                 Close()
+                Return
             End If
             AddHandler ValueRepositoryEdit.KeyDown, AddressOf ValueRepositoryEdit_KeyDown
             If IsGroupMode Then GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144309576), CallerVerifier.GetString2(-1142514686), ColumnInfo) Else GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144309576), CallerVerifier.GetString2(-1144218178), ColumnInfo)
