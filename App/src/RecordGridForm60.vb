@@ -279,8 +279,8 @@ Public Class RecordGridForm60
 
             If _columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Close does not end this method, so the following steps still run.
                 Me.Close()
+                Return
             End If
 
 
