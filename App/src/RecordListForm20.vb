@@ -193,6 +193,7 @@ Public NotInheritable Class RecordListForm20
             If _callingGrid.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("The module settings could not be loaded, please contact system administrator"), TranslationModule.Translate("Access Denied"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             GridHelper.SetColumnLayoutValue("PrintName", "Print Name", _callingGrid)
