@@ -216,8 +216,8 @@ Public NotInheritable Class RecordListForm5
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletions refer to the table being replaced, so they are dropped on every
             ' load, including Refresh.
-            deletedIds.Clear()
             DataGrid.DataSource = DataAccess2.FillDataTable(selectSql, "")
+            deletedIds.Clear()
 
         Finally
             ' Closed in Finally so a failed query does not leave the wait form open.
