@@ -133,6 +133,7 @@ Public NotInheritable Class RecordListForm9
             If solbetorSetData.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Form Setting Data not found"), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("Name", "Master Data", solbetorSetData)
