@@ -276,7 +276,8 @@ Public NotInheritable Class RecordListForm9
                 apakahData = True
                 If reload Then ReloadItem_ItemClick(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
