@@ -41,6 +41,8 @@ Public NotInheritable Class RecordListForm8
         SelectionModeItem.Visibility = CType(GridHelper.BoolToIndex(barButtonSearch1), BarItemVisibility)
         ' AllowMultiSelect
         gridView1.OptionsSelection.MultiSelect = booAllowMultiSelect
+        MultiSelectToggleItem.Checked = booAllowMultiSelect
+        SelectionModeItem.Checked = booMultiSelectMode
         ' True selects whole rows; False selects individual cells.
         If booMultiSelectMode Then
             gridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -82,7 +84,7 @@ Public NotInheritable Class RecordListForm8
             GroupPanelItem_CheckedChanged(Nothing, Nothing)
             ' These calls run after the Checked values above are set, so the grid options follow
             ' the bar items. The last two reapply MultiSelectMode and MultiSelect from the check
-            ' items, replacing what the constructor set from its arguments.
+            ' items, which the constructor set from its arguments.
             AutoFilterItem_CheckedChanged(Nothing, Nothing)
             SelectionModeItem_CheckedChanged(Nothing, Nothing)
             MultiSelectToggleItem_CheckedChanged(Nothing, Nothing)
