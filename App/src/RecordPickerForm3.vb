@@ -99,6 +99,8 @@ Public NotInheritable Class RecordPickerForm3
         Me.MultiSelectItem.Visibility = GridHelper.BoolToIndex(_wBloccaAggiungi)
         Me.MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(_wClick)
         Me.RecordsView.OptionsSelection.MultiSelect = _wModifica
+        Me.MultiSelectItem.Checked = _wModifica
+        Me.MultiSelectModeItem.Checked = _wMultiCheck
         ' True gives whole-row highlighting, False gives cell highlighting.
         ' MultiSelectModeItem_CheckedChanged later resets this from the item's checked state
         ' during Load.
