@@ -349,7 +349,7 @@ Public Class RecordSelectionForm
                 & DataAccess.BuildQualifiedPath("cat_active", "ms_category_log") & "', " _
                 & IIf(PreviewButton.TabIndex = 0, _
                     "'SELECT cat_id_pk FROM " & DataAccess.AppDataFolderName & ".dbo.ms_category_log WHERE cat_idx_fk = " & LookupEdit.EditValue & " AND " & DataAccess.BuildQualifiedPath("cat_parent_fk", "ms_category_log") & " " _
-                        & IIf(Not TagCheck.Checked, String.Empty, " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_parent_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_active", "ms_category_log") & " = 1") _
+                        & IIf(Not TagCheck.Checked, " IS NOT NULL", " IS NOT NULL AND " & DataAccess.BuildQualifiedPath("cat_parent_fk", "ms_category_log") & " IN (16, 9) AND " & DataAccess.BuildQualifiedPath("cat_active", "ms_category_log") & " = 1") _
                         & "'", _
                     "'" & LookupEdit.EditValue & "'" & ", '" & PreviewButton.Tag & "'") _
                 & ", 0"
