@@ -90,6 +90,8 @@ Public NotInheritable Class RecordsForm2
                     MainView.CloseEditor()
                     If MainView.UpdateCurrentRow Then
                         SaveModifiedRows(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf choice = DialogResult.Cancel Then
                     e.Cancel = True
