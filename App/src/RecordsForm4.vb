@@ -72,11 +72,13 @@ Public NotInheritable Class RecordsForm4
                     ' missed.
                     GridViewValue.CloseEditor()
                     ' False when the row fails ValidateRow; the save is then skipped and the form
-                    ' still closes.
+                    ' stays open.
                     If GridViewValue.UpdateCurrentRow Then
                         ' False skips the reload, since the form is closing anyway.
                         UpdateData(False)
                         If GridHelper.HasPendingChangesOrDeletions(GridViewValue, masterIds) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf apswer = DialogResult.Cancel Then
                     e.Cancel = True
