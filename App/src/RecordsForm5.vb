@@ -382,6 +382,8 @@ Public NotInheritable Class RecordsForm5
                     If Me.DataView.UpdateCurrentRow Then
                         Me.SaveChanges(False)
                         If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.changedKeys) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf xm = DialogResult.Cancel Then
                     e.Cancel = True
