@@ -83,6 +83,7 @@ Public NotInheritable Class RecordsForm8
                     If DataView.UpdateCurrentRow() Then
                         ' No reload here because the window is closing.
                         FormUpdate(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, deletedIds) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
