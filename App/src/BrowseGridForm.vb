@@ -100,8 +100,8 @@ Public NotInheritable Class BrowseGridForm
 
     ''' <summary>
     ''' Yes saves without reloading, since the form is going away. No closes and discards. Only
-    ''' Cancel keeps the form open. If the row fails validation or the save returns False, the form
-    ''' still closes.
+    ''' Cancel keeps the form open. If the row fails validation, the form stays open; if the save
+    ''' returns False, the form still closes.
     ''' </summary>
     Private Sub ImportExcel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -121,6 +121,8 @@ Public NotInheritable Class BrowseGridForm
                     If MainView.UpdateCurrentRow Then
                         ' Modifica avvenuta
                         bottoneNuovoModificaSulDB(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     'Il Cancel impone la scelta sulla chiusura, per cui non esce
