@@ -90,7 +90,7 @@ Public NotInheritable Class DataBrowserForm2
                         ' first. UpdateCurrentRow returns False when ValidateRow rejects the row,
                         ' and then nothing is saved. No reload is done because the form is
                         ' closing.
-                        If Me.DataView.UpdateCurrentRow Then Me.SaveData(False)
+                        If Me.DataView.UpdateCurrentRow Then Me.SaveData(False) Else e.Cancel = True
                     Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
                 End Select
