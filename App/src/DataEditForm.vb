@@ -69,7 +69,7 @@ Public NotInheritable Class DataEditForm
                 Dim dialogresult As Integer = XtraMessageBox.Show(TranslationModule.Translate("dati modificati vuoi salvarli"), TranslationModule.Translate("dati modificati"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If dialogresult = System.Windows.Forms.DialogResult.Yes Then
                     GridView1.CloseEditor()
-                    If GridView1.UpdateCurrentRow Then manageUpdateData(False)
+                    If GridView1.UpdateCurrentRow Then manageUpdateData(False) Else e.Cancel = True
                 ElseIf dialogresult = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
