@@ -101,6 +101,8 @@ Public Class DataGridEditForm
                         MainGridView.CloseEditor()
                         If MainGridView.UpdateCurrentRow Then
                             _SaveData(False)
+                        Else
+                            e.Cancel = True
                         End If
 
                     Case DialogResult.Cancel
