@@ -76,6 +76,8 @@ Partial Public NotInheritable Class DataGridForm11
                     Me.View.CloseEditor()
                     If Me.View.UpdateCurrentRow Then
                         main_form_Save_Click(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf _answer = DialogResult.Cancel Then
                     e.Cancel = True
