@@ -97,6 +97,8 @@ Public NotInheritable Class DataGridForm12
                     ' If the current row fails validation, nothing is saved and closing goes on.
                     If GridView.UpdateCurrentRow() Then
                         SaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf iDialogResult = DialogResult.Cancel Then
                     ' Only Cancel keeps the form open. No closes it and drops the changes, and No
