@@ -109,6 +109,8 @@ Public NotInheritable Class DataGridForm14
                     If MainView.UpdateCurrentRow Then
                         ' The form is closing, so the grid is not reloaded after saving.
                         PostData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = 2 Then
                     e.Cancel = True
