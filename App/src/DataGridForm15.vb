@@ -86,7 +86,7 @@ Public Class DataGridForm15
                     ' before UpdateCurrentRow validates the row. SaveChanges(False) skips the
                     ' reload because the form is closing.
                     DataView.CloseEditor()
-                    If DataView.UpdateCurrentRow Then SaveChanges(False)
+                    If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                 ElseIf result = 2 Then 'Cancel ise kapatmayı iptal et
                     e.Cancel = True
                 End If
