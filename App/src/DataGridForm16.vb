@@ -72,7 +72,7 @@ Public Class DataGridForm16
                     DataView.CloseEditor()
                     ' Save runs only if the focused row passes ValidateRow. It is called with
                     ' False because the form is closing and reloading would be wasted.
-                    If DataView.UpdateCurrentRow() Then Save(False)
+                    If DataView.UpdateCurrentRow() Then Save(False) Else e.Cancel = True
                 ElseIf resp = Windows.Forms.DialogResult.Cancel Then
                     ' Aqui se cancela el cierre '
                     e.Cancel = True
