@@ -119,7 +119,7 @@ Public Class DataGridForm18
                         ' CloseEditor pushes the open cell's value into the row. UpdateCurrentRow
                         ' then runs ValidateRow and returns False when the row is rejected, and in
                         ' that case nothing is saved.
-                        If GridViewMain.UpdateCurrentRow Then SaveChanges(False)
+                        If GridViewMain.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
 
                     ElseIf answer = vbCancel Then
                         e.Cancel = True
