@@ -128,6 +128,8 @@ Public NotInheritable Class DataGridForm19
                     If DataView.UpdateCurrentRow Then
                         ' False skips the reload, since the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf wResult = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No closes it, and the unsaved changes are lost.
