@@ -106,7 +106,7 @@ Public NotInheritable Class DataGridForm20
                     DataView.CloseEditor()
                     ' If the current row fails validation, nothing is saved and the form still
                     ' closes.
-                    If DataView.UpdateCurrentRow Then SaveChanges(False)
+                    If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                 ElseIf mOption = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
