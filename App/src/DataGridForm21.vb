@@ -86,6 +86,8 @@ Public NotInheritable Class DataGridForm21
                     ' is saved.
                     If GridView1.UpdateCurrentRow Then
                         ilk_degerleri_aktar(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
