@@ -62,7 +62,7 @@ Public Class DataGridForm30
                 GridView1.CloseEditor()
                 ' Save runs only when the focused row passes ValidateRow, so an invalid row is
                 ' never written on close.
-                If GridView1.UpdateCurrentRow() Then Save(False)
+                If GridView1.UpdateCurrentRow() Then Save(False) Else e.Cancel = True
             ElseIf aa = DialogResult.Cancel Then
                 ' Cancel keeps the form open with its unsaved rows still in the grid.
                 e.Cancel = True
