@@ -73,8 +73,8 @@ Public NotInheritable Class DataGridForm32
                     ' without it the last edit would not be saved.
                     GridView.CloseEditor()
                     ' If the row fails validation, UpdateCurrentRow returns False and nothing is
-                    ' saved; the close itself is not cancelled.
-                    If GridView.UpdateCurrentRow() Then aggiornaDs(False)
+                    ' saved; the close is then cancelled.
+                    If GridView.UpdateCurrentRow() Then aggiornaDs(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
