@@ -96,12 +96,14 @@ Public Class DataGridForm33
                 seleQ = XtraMessageBox.Show(TranslationModule.Translate("Existe alteração que ainda não foi atualizada, deseja sair?"), TranslationModule.Translate("Informação do sistema"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If seleQ = DialogResult.Yes Then
                     ' CloseEditor commits the value still in the active cell. If UpdateCurrentRow
-                    ' then fails validation, nothing is saved and the form still closes.
+                    ' then fails validation, nothing is saved and the form stays open.
                     GridMainView.CloseEditor()
                     If GridMainView.UpdateCurrentRow() Then
                         ' False skips the reload because the form is closing. No closes without
                         ' saving, and Cancel keeps the form open.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf seleQ = DialogResult.Cancel Then
                     e.Cancel = True
