@@ -77,9 +77,9 @@ Public NotInheritable Class DataGridForm35
                 If answer = DialogResult.Yes Then
                     MainGridView.CloseEditor()
                     ' If the row fails validation, UpdateCurrentRow returns False and nothing is
-                    ' saved, but the close still goes ahead because e.Cancel stays False. Only
+                    ' saved, and e.Cancel keeps the form open. Otherwise only
                     ' Cancel keeps the form open.
-                    If MainGridView.UpdateCurrentRow Then SaveChanges(False)
+                    If MainGridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
