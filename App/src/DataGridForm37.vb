@@ -100,9 +100,9 @@ Public NotInheritable Class DataGridForm37
                 Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate("Data belum disimpan. Simpan perubahan?"), TranslationModule.Translate("Simpan Data"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     GridView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved and the form still
-                    ' closes, because Cancel stays False.
-                    If GridView.UpdateCurrentRow() Then sSimpan(False)
+                    ' If the current row fails validation, nothing is saved and the form stays
+                    ' open.
+                    If GridView.UpdateCurrentRow() Then sSimpan(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
