@@ -82,6 +82,8 @@ Partial Public NotInheritable Class DataGridForm38
 						' Passes False because the form is closing, so reloading the grid would be
 						' wasted work.
 						SaveChanges(False)
+					Else
+						e.Cancel = True
 					End If
 				ElseIf result = DialogResult.Cancel Then
 					e.Cancel = True
