@@ -63,7 +63,7 @@ Public Class DataGridForm39
                 Dim cevap = XtraMessageBox.Show(TranslationModule.Translate("Kapatmadan Önce Kolonlardaki Değişiklikleri Kaydetmek İster misiniz ?"), TranslationModule.Translate("Değişiklik Yapılmış"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If cevap = DialogResult.Yes Then
                     DataView.CloseEditor()
-                    If DataView.UpdateCurrentRow Then Kaydet(False)
+                    If DataView.UpdateCurrentRow Then Kaydet(False) Else e.Cancel = True
                 Else
                     If cevap = DialogResult.Cancel Then e.Cancel = True
                 End If
