@@ -78,10 +78,12 @@ Public NotInheritable Class DataGridForm41
                     ' This commits the value still in the cell editor. Without it, the value being
                     ' typed would not reach the row.
                     Me.mainGridView.CloseEditor()
-                    ' If the current row fails ValidateRow, nothing is saved and the close still
-                    ' goes ahead.
+                    ' If the current row fails ValidateRow, nothing is saved and the close is
+                    ' cancelled.
                     If Me.mainGridView.UpdateCurrentRow() Then
                         FormSearc(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf dialogResult = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
