@@ -58,9 +58,8 @@ Public Class DataGridForm42
                 If answer = vbYes Then
                     GridView1.CloseEditor()
                     ' CloseEditor pushes the open cell edit into the row first. If
-                    ' UpdateCurrentRow fails validation, no save runs and the form still closes,
-                    ' because e.Cancel stays False.
-                    If GridView1.UpdateCurrentRow() Then SaveChanges(False)
+                    ' UpdateCurrentRow fails validation, no save runs and the form stays open.
+                    If GridView1.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
