@@ -78,7 +78,7 @@ Public Class DataGridForm43
           ' CloseEditor first commits the open cell into the row. UpdateCurrentRow returns False
           ' when ValidateRow rejects the row, and then nothing is saved. False means no reload,
           ' because the form is closing anyway.
-          If GridView.UpdateCurrentRow = True Then bar_upd(False)
+          If GridView.UpdateCurrentRow = True Then bar_upd(False) Else e.Cancel = True
         ElseIf risp = DialogResult.Cancel Then
           e.Cancel = True
         End If
