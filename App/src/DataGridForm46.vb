@@ -71,7 +71,7 @@ Public Class DataGridForm46
                     ' Posts the open cell edit first. If the current row fails validation, nothing
                     ' is saved.
                     Me.GridView.CloseEditor()
-                    If Me.GridView.UpdateCurrentRow() Then Call SaveChanges(False)
+                    If Me.GridView.UpdateCurrentRow() Then Call SaveChanges(False) Else e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
