@@ -77,7 +77,7 @@ Public NotInheritable Class DataGridForm6
                     dataGridView.CloseEditor()
                     ' UpdateCurrentRow returns False when the focused row fails validation, and
                     ' then nothing is saved.
-                    If dataGridView.UpdateCurrentRow() Then RashodDetiForm_Saving(False)
+                    If dataGridView.UpdateCurrentRow() Then RashodDetiForm_Saving(False) Else e.Cancel = True
 
                 ElseIf (state = DialogResult.Cancel) Then
 
