@@ -106,6 +106,8 @@ Public NotInheritable Class DataGridForm7
                     MainGridView.CloseEditor()
                     If MainGridView.UpdateCurrentRow() Then
                         SimpanData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf msg = Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the form open with its edits and pending deletions intact.
