@@ -67,6 +67,8 @@ Public NotInheritable Class DataGridForm8
                     ' SaveChanges runs only when the focused row passes ValidateRow.
                     If Me.DataView.UpdateCurrentRow Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
