@@ -102,6 +102,8 @@ Public NotInheritable Class DataGridForm9
                         GridView.CloseEditor()
                         If GridView.UpdateCurrentRow Then
                             BarCheckItem_default_proxy(False)
+                        Else
+                            e.Cancel = True
                         End If
                     Case 2
                         e.Cancel = True
