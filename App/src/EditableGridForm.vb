@@ -111,6 +111,8 @@ Public NotInheritable Class EditableGridForm
                     GridView.CloseEditor()
                     If GridView.UpdateCurrentRow Then
                         Call SaveGridRow(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf nResult = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No lets it close and drops the pending changes.
