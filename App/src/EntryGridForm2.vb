@@ -83,7 +83,7 @@ Partial Public NotInheritable Class EntryGridForm2
                 ' without saving.
                 If answer = vbYes Then
                     MainGridView.CloseEditor()
-                    If MainGridView.UpdateCurrentRow Then SaveRecord(False)
+                    If MainGridView.UpdateCurrentRow Then SaveRecord(False) Else e.Cancel = True
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
