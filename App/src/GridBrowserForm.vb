@@ -91,6 +91,8 @@ Public Class GridBrowserForm
                     ' empty "ry", and then nothing is saved.
                     If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.No Then
 
