@@ -102,7 +102,7 @@ Public Class GridDataForm
                     ' CloseEditor commits the value in the open cell editor, and UpdateCurrentRow
                     ' posts the row. SaveIt runs only if the row passes validation. It gets False
                     ' because the form is closing and a reload would be wasted.
-                    If Me.GridView.UpdateCurrentRow() Then Call SaveIt(False)
+                    If Me.GridView.UpdateCurrentRow() Then Call SaveIt(False) Else e.Cancel = True
                 ElseIf rt = 2 Then
                     e.Cancel = True
                 End If
