@@ -109,6 +109,8 @@ Public NotInheritable Class GridEditForm
                     If DataView.UpdateCurrentRow() Then
                         ' No reload here because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf msgResult = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No closes it and drops the pending edits and
