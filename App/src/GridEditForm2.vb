@@ -91,7 +91,7 @@ Public Class GridEditForm2
                         MainView.CloseEditor()
                         ' UpdateCurrentRow must commit the focused row through ValidateRow before
                         ' SaveChanges runs. reload is False because the form is closing.
-                        If MainView.UpdateCurrentRow() Then SaveChanges(False)
+                        If MainView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
 
                     Case DialogResult.Cancel
                         e.Cancel = True
