@@ -105,6 +105,8 @@ Public NotInheritable Class GridEditForm3
                     If DataGridView.UpdateCurrentRow() Then
                         ' False skips the reload because the form is closing.
                         SaveGrid(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf SaveConfirm = Windows.Forms.DialogResult.Cancel Then
