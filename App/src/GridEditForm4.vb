@@ -58,7 +58,7 @@ Partial Public NotInheritable Class GridEditForm4
     Dim KeluarKemanaSaya As Boolean = False
     ''' <summary>
     ''' Yes commits the active row and saves. If the row fails validation, nothing is saved and the
-    ''' form still closes. Cancel keeps the form open. No (the default button) closes without
+    ''' form stays open. Cancel keeps the form open. No (the default button) closes without
     ''' saving. Exceptions are swallowed so closing is never blocked by an error.
     ''' </summary>
     Private Sub formbuku_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
@@ -73,6 +73,8 @@ Partial Public NotInheritable Class GridEditForm4
                     If GridView.UpdateCurrentRow = True Then
                         ' False skips the reload because the form is about to close.
                         Simpandata(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf hasil = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
