@@ -103,7 +103,7 @@ Public Class GridEditForm5
                     'Κάνε UPDATE την εγγραφή.
                     MainView.CloseEditor()
                     ' False skips the reload, since the form is closing anyway.
-                    If MainView.UpdateCurrentRow Then SaveTransact(False)
+                    If MainView.UpdateCurrentRow Then SaveTransact(False) Else e.Cancel = True
                 ElseIf msgRes1 = vbCancel Then
                     e.Cancel = True
                 End If
