@@ -90,8 +90,8 @@ Public NotInheritable Class GridEditForm6
                 If answer = Windows.Forms.DialogResult.Yes Then
                     obj_ScadenzeView.CloseEditor()
                     ' Saves without reloading because the form is closing. If the current row
-                    ' fails validation, nothing is saved and the form still closes.
-                    If obj_ScadenzeView.UpdateCurrentRow() Then BarSalva_Click(False)
+                    ' fails validation, nothing is saved and the form stays open.
+                    If obj_ScadenzeView.UpdateCurrentRow() Then BarSalva_Click(False) Else e.Cancel = True
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
