@@ -95,7 +95,7 @@ Public NotInheritable Class GridEditForm7
                 If answer = vbYes Then
                     ' CloseEditor pushes the open cell value into the row, and UpdateCurrentRow
                     ' runs row validation. The save runs only if that validation passes.
-                    mainGridView.CloseEditor() : If mainGridView.UpdateCurrentRow Then SaveChanges(False)
+                    mainGridView.CloseEditor() : If mainGridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
