@@ -109,7 +109,7 @@ Public Class GridEditorForm
                 Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     GridView.CloseEditor()
-                    If GridView.UpdateCurrentRow() Then SaveChanges(False)
+                    If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
