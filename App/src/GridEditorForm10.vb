@@ -85,6 +85,8 @@ Public NotInheritable Class GridEditorForm10
                     Me.GridView.CloseEditor()
                     If (Me.GridView.UpdateCurrentRow()) Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = 2 Then
 
