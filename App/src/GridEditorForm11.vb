@@ -163,6 +163,8 @@ Public NotInheritable Class GridEditorForm11
                     If GridView.UpdateCurrentRow() Then
                         ' False skips reloading the grid because the form is closing.
                         SaveThisForm(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf sQuestion = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
