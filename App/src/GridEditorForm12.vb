@@ -116,9 +116,11 @@ Public NotInheritable Class GridEditorForm12
                 If tmp = DialogResult.Yes Then
                     MainGridView.CloseEditor()
                     ' UpdateCurrentRow raises ValidateRow. If the current row fails validation
-                    ' nothing is saved, yet the close still goes ahead.
+                    ' nothing is saved and the close is cancelled.
                     If MainGridView.UpdateCurrentRow Then
                         _UpdateAtributes(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf tmp = DialogResult.Cancel Then
                     e.Cancel = True
