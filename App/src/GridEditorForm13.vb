@@ -112,6 +112,8 @@ Public Class GridEditorForm13
                     If Me.DataView.UpdateCurrentRow() Then
                         ' No reload here, because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
