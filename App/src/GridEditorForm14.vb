@@ -71,11 +71,13 @@ Partial Public NotInheritable Class GridEditorForm14
                     ' Commits the value still in the cell editor, so the save includes the edit
                     ' being typed.
                     Me.MainGridView.CloseEditor()
-                    ' Returns False when ValidateRow rejects the row; then nothing is saved and,
-                    ' since e.Cancel stays False, the form still closes.
+                    ' Returns False when ValidateRow rejects the row; then nothing is saved and
+                    ' the form stays open.
                     If Me.MainGridView.UpdateCurrentRow() Then
                         ' No reload, because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel is the only answer that keeps the form open; No closes it and drops
