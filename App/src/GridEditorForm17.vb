@@ -83,7 +83,7 @@ Public NotInheritable Class GridEditorForm17
     ''' <summary>
     ''' cancelform skips the prompt when loading closed the form. The default button is No. On Yes,
     ''' the open cell is committed and validated first; if validation fails, nothing is saved and
-    ''' the form still closes.
+    ''' the form stays open.
     ''' </summary>
     Private Sub ivnt_closing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -93,7 +93,7 @@ Public NotInheritable Class GridEditorForm17
                     Case DialogResult.Yes
                         Me.DataView.CloseEditor()
                         ' False skips the reload, since the form is closing.
-                        If Me.DataView.UpdateCurrentRow() Then ADVS(False)
+                        If Me.DataView.UpdateCurrentRow() Then ADVS(False) Else e.Cancel = True
                     Case DialogResult.Cancel
                         e.Cancel = True
                 End Select
