@@ -97,7 +97,7 @@ Public NotInheritable Class GridEditorForm18
                     DataView.CloseEditor()
                     ' Passes False because the form is closing and reloading the grid would be
                     ' wasted work. The save runs only if the focused row passes ValidateRow.
-                    If DataView.UpdateCurrentRow Then GridView1_Update(False)
+                    If DataView.UpdateCurrentRow Then GridView1_Update(False) Else e.Cancel = True
                 ElseIf kq = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
