@@ -77,6 +77,8 @@ Public NotInheritable Class GridEditorForm19
                     Me.DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         kayitiolustur(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
