@@ -116,7 +116,7 @@ Public NotInheritable Class GridEditorForm2
                     Me.DataView.CloseEditor()
                     ' If the focused row fails validation, UpdateCurrentRow returns False and
                     ' nothing is saved. Reload is false because the form is closing.
-                    If Me.DataView.UpdateCurrentRow() Then Call SaveChanges(False)
+                    If Me.DataView.UpdateCurrentRow() Then Call SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
