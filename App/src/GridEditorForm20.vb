@@ -82,9 +82,11 @@ Public Class GridEditorForm20
                 If dr = System.Windows.Forms.DialogResult.Yes Then
                     DataView.CloseEditor()
                     ' UpdateCurrentRow returns False when the current row fails ValidateRow. In
-                    ' that case nothing is saved and e.Cancel stays unset.
+                    ' that case nothing is saved and e.Cancel keeps the form open.
                     If DataView.UpdateCurrentRow = True Then
                         FormisWinaSaxelmZRvanelidatora(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf dr = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
