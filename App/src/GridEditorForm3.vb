@@ -80,8 +80,8 @@ Public NotInheritable Class GridEditorForm3
                 If answer = DialogResult.Yes Then
                     Me.DataView.CloseEditor()
                     ' UpdateCurrentRow runs ValidateRow. If the focused row fails, nothing is
-                    ' saved, and because e.Cancel stays False the form still closes.
-                    If DataView.UpdateCurrentRow = True Then SaveData(False)
+                    ' saved, and e.Cancel keeps the form open.
+                    If DataView.UpdateCurrentRow = True Then SaveData(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     'An huy dong lenh
                     e.Cancel = True
