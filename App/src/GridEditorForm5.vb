@@ -114,6 +114,8 @@ Public NotInheritable Class GridEditorForm5
                     GridView.CloseEditor()
                     If GridView.UpdateCurrentRow Then
                         simpanGrid(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf v_reply = DialogResult.Cancel Then
