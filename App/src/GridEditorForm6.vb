@@ -119,6 +119,8 @@ Public NotInheritable Class GridEditorForm6
                     If (Me.DataView.UpdateCurrentRow) Then
                         ' This does not reload, because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf (ab = System.Windows.Forms.DialogResult.Cancel) Then
                     e.Cancel = True
