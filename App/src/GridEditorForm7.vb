@@ -80,7 +80,7 @@ Public Class GridEditorForm7
                     ' through ValidateRow, and the save runs only if the row posts.
                     DataView.CloseEditor()
                     ' No reload, since the form is going away.
-                    If DataView.UpdateCurrentRow() Then SaveChanges(False)
+                    If DataView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
