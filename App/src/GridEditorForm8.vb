@@ -86,7 +86,7 @@ Public NotInheritable Class GridEditorForm8
                     ' The editor is closed first so the value being typed reaches the row. Nothing
                     ' is saved if the row fails validation. SaveData gets False because reloading
                     ' is pointless while closing.
-                    If Me.GridView.UpdateCurrentRow = True Then SaveData(False)
+                    If Me.GridView.UpdateCurrentRow = True Then SaveData(False) Else e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     ' Only Cancel keeps the form open; No closes and drops the changes.
                     e.Cancel = True
