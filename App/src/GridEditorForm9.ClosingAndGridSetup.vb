@@ -59,9 +59,11 @@ Partial Public NotInheritable Class GridEditorForm9
                     ' not be part of the save.
                     DataGridView.CloseEditor()
                     ' When UpdateCurrentRow returns False, SaveChanges is not called and the form
-                    ' still closes, because e.Cancel stays unset.
+                    ' stays open.
                     If DataGridView.UpdateCurrentRow Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel keeps the window open with the edits intact. No closes without
