@@ -101,6 +101,8 @@ Public NotInheritable Class GridForm3
                     ' then skipped.
                     If GridView.UpdateCurrentRow Then
                         SaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf _confirm = DialogResult.Cancel Then
                     e.Cancel = True
