@@ -42,9 +42,11 @@ Partial Public NotInheritable Class GridForm4
                     ' the edit in progress would not reach the row before UpdateCurrentRow.
                     DataView.CloseEditor()
                     ' SaveChanges runs only when UpdateCurrentRow returns True; otherwise nothing
-                    ' is saved, yet the close goes ahead.
+                    ' is saved and the close is cancelled.
                     If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel is the only answer that keeps the form open; No closes it without
