@@ -81,11 +81,13 @@ Public NotInheritable Class GridForm5
                     Case System.Windows.Forms.DialogResult.Yes
                         ' CloseEditor commits the value still in the cell editor. UpdateCurrentRow
                         ' then runs row validation and returns False if it fails, in which case
-                        ' nothing is saved and closing is not cancelled.
+                        ' nothing is saved and closing is cancelled.
                         GridView.CloseEditor()
                         If GridView.UpdateCurrentRow Then
                             ' False skips the reload because the window is about to close.
                             SaveData2(False)
+                        Else
+                            e.Cancel = True
                         End If
                     Case System.Windows.Forms.DialogResult.No
                     Case System.Windows.Forms.DialogResult.Cancel
