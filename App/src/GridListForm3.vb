@@ -91,6 +91,8 @@ Public NotInheritable Class GridListForm3
                     If MainGridView.UpdateCurrentRow() Then
                         ' False means no reload after saving, because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
