@@ -100,6 +100,8 @@ Public NotInheritable Class GridLookupForm
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         ImportCustomerData(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf u = DialogResult.Cancel Then
