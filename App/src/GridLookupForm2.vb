@@ -89,8 +89,8 @@ Public NotInheritable Class GridLookupForm2
                     GridView.CloseEditor()
                     ' CloseEditor pushes the open cell's value into the row. UpdateCurrentRow runs
                     ' ValidateRow, and it returns False for a rejected row. In that case nothing
-                    ' is saved and the form still closes, because e.Cancel is not set.
-                    If GridView.UpdateCurrentRow() Then SaveChanges(False)
+                    ' is saved and the form stays open.
+                    If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
