@@ -113,7 +113,7 @@ Public NotInheritable Class GridPickerForm
                     DataView.CloseEditor()
                     ' If the current row fails ValidateRow, nothing is saved and the form still
                     ' closes.
-                    If DataView.UpdateCurrentRow() Then SaveRows(False)
+                    If DataView.UpdateCurrentRow() Then SaveRows(False) Else e.Cancel = True
                 ElseIf hasilKonfirmasi = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
