@@ -111,7 +111,7 @@ Public NotInheritable Class InventoryGridForm
                     ' CloseEditor commits the cell being edited and UpdateCurrentRow validates the
                     ' row. Saving happens only if both succeed, and it does not reload because the
                     ' form is closing.
-                    If MainGridView.UpdateCurrentRow() Then SaveChanges(False)
+                    If MainGridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = 2 Then
                     e.Cancel = True
                 End If
