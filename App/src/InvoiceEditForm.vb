@@ -108,9 +108,11 @@ Partial Public NotInheritable Class InvoiceEditForm
                 If answer = System.Windows.Forms.DialogResult.Yes Then
                     Me.GridView.CloseEditor()
                     ' UpdateCurrentRow returns False when the row fails validation. Nothing is
-                    ' saved then, yet the form still closes because e.Cancel stays False.
+                    ' saved then, and the form stays open.
                     If Me.GridView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
