@@ -98,6 +98,8 @@ Public Class ItemGridForm2
                     If (Me.MainGridView.UpdateCurrentRow) Then
                         ' There is no refresh here because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel keeps the form open with all pending edits and deletions intact.
