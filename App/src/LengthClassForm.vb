@@ -57,7 +57,7 @@ Public NotInheritable Class LengthClassForm
                     ' CloseEditor pushes the open cell value into the row first. UpdateCurrentRow
                     ' returns False when ValidateRow rejects the row, and then nothing is saved.
                     MainView.CloseEditor()
-                    If MainView.UpdateCurrentRow Then DoInsertOrUpdate(False)
+                    If MainView.UpdateCurrentRow Then DoInsertOrUpdate(False) Else e.Cancel = True
                 ElseIf confirmation = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
