@@ -108,7 +108,7 @@ Public NotInheritable Class LookUpGridForm
                     ' Uses populatelagi False because the form is closing and reloading the grid
                     ' is pointless. If the row fails validation, UpdateCurrentRow returns False
                     ' and nothing is saved.
-                    If Me.GridView1.UpdateCurrentRow Then Me.InsertUpdate_after_Close(False)
+                    If Me.GridView1.UpdateCurrentRow Then Me.InsertUpdate_after_Close(False) Else e.Cancel = True
                 ElseIf sure = vbCancel Then
                     ' Cancel keeps the form open. No closes without saving.
                     e.Cancel = True
