@@ -58,7 +58,7 @@ Public Class LookupGridForm2
                     ' row. If row validation fails, UpdateCurrentRow returns False and nothing is
                     ' saved.
                     DataGridView.CloseEditor()
-                    If DataGridView.UpdateCurrentRow() Then SaveChanges(False)
+                    If DataGridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     ' Keeps the form open with all pending edits and deletions intact.
                     e.Cancel = True
