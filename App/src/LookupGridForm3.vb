@@ -83,6 +83,8 @@ Partial Public Class LookupGridForm3
                 If GridView.UpdateCurrentRow Then
                     'Add and update data in table.
                     LoadFirstCategory(False)
+                Else
+                    e.Cancel = True
                 End If
             ElseIf Interep = DialogResult.Cancel Then
                 ' Cancel keeps the window open with its changes intact.
