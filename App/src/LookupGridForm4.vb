@@ -97,7 +97,7 @@ Public NotInheritable Class LookupGridForm4
                         DataView.CloseEditor()
                         ' If row validation rejects the current row, nothing is saved. The reload
                         ' is skipped because the form is closing.
-                        If DataView.UpdateCurrentRow Then SaveChanges(False)
+                        If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                     Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
                 End Select
