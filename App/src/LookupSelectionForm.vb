@@ -158,6 +158,8 @@ Public NotInheritable Class LookupSelectionForm
 
                         SaveChanges(False)
 
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
