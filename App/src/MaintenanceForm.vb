@@ -68,7 +68,7 @@ Public NotInheritable Class MaintenanceForm
                     ' CloseEditor pushes the open cell editor's value into the row.
                     ' UpdateCurrentRow returns False when ValidateRow rejects the row, and then
                     ' nothing is saved. No reload follows because the window is closing.
-                    If GridMainView.UpdateCurrentRow() Then SaveData(False)
+                    If GridMainView.UpdateCurrentRow() Then SaveData(False) Else e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
