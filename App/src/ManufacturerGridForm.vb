@@ -93,7 +93,7 @@ Public NotInheritable Class ManufacturerGridForm
 
             If answer = System.Windows.Forms.DialogResult.Yes Then
                 Me.DataView.CloseEditor()
-                If Me.DataView.UpdateCurrentRow() Then SaveChanges(False)
+                If Me.DataView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
             ElseIf answer = System.Windows.Forms.DialogResult.Cancel Then
                 e.Cancel = True
             End If
