@@ -145,6 +145,8 @@ Private Sub frmComponentesVarios_FormClosing(ByVal sender As Object, ByVal e As 
                 If CxcGridView1.UpdateCurrentRow Then
                     BarButtonItem1Actived(False)
 
+                Else
+                    e.Cancel = True
                 End If
 
             ElseIf myResult = System.Windows.Forms.DialogResult.Cancel Then
