@@ -79,11 +79,13 @@ Public NotInheritable Class PageListForm
                 If answer = vbYes Then
                     GetPagesView.CloseEditor()
                     ' If the current row fails validation (for example an empty Descrizione),
-                    ' nothing is saved but the form still closes. Only Cancel keeps it open, and
+                    ' nothing is saved and the form stays open. Otherwise only Cancel keeps it open, and
                     ' No closes it and drops the changes.
                     If GetPagesView.UpdateCurrentRow() Then
                         ' There is no reload here because the form is about to close.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
