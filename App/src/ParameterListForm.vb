@@ -68,6 +68,8 @@ Public NotInheritable Class ParameterListForm
                         If RecordView.UpdateCurrentRow = True Then
                             ' False skips the reload, because the form is closing anyway.
                             Salva(False)
+                        Else
+                            e.Cancel = True
                         End If
                     Case DialogResult.Cancel
                         e.Cancel = True
