@@ -61,6 +61,8 @@ Public NotInheritable Class ProductDiscountForm
                     ' then nothing is saved.
                     If Me.DataView.UpdateCurrentRow Then
                         Call SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
