@@ -54,13 +54,15 @@ Public NotInheritable Class ProductImageForm
         Try
             ' Yes saves without reloading, because the form is closing. Cancel keeps the form
             ' open. No closes it and discards the changes. If the focused row fails validation on
-            ' Yes, nothing is saved and the close goes ahead.
+            ' Yes, nothing is saved and the form stays open.
             If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.DeletedKeys) = True Then
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     Me.DataView.CloseEditor()
                     If Me.DataView.UpdateCurrentRow() = True Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
