@@ -93,7 +93,7 @@ Partial Public NotInheritable Class ProductSpecialForm
                 If iMsgRes = DialogResult.Yes Then
                     gridView1.CloseEditor()
                     ' The save runs only if the focused row passes gridView_ValidateRow.
-                    If gridView1.UpdateCurrentRow() Then Me.SaveData(False)
+                    If gridView1.UpdateCurrentRow() Then Me.SaveData(False) Else e.Cancel = True
                 ElseIf iMsgRes = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
