@@ -80,11 +80,13 @@ Partial Public NotInheritable Class RecordBrowserForm2
                 If resultDr = DialogResult.Yes Then
                     ' CloseEditor pushes the open cell's value into the row. UpdateCurrentRow then
                     ' runs ValidateRow and returns False for an invalid row, so nothing is saved
-                    ' and the form still closes.
+                    ' and the form stays open.
                     GridView.CloseEditor()
                     If GridView.UpdateCurrentRow() Then
                         ' False skips the reload, since the form is closing.
                         SaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf resultDr = DialogResult.Cancel Then
