@@ -58,7 +58,7 @@ Public NotInheritable Class RecordEditForm11
     ''' <summary>
     ''' Yes saves without reloading, because the window is about to close. Cancel keeps the window
     ''' open. No closes it and drops the edits. If the focused row fails validation, the save is
-    ''' skipped and the window still closes. Any exception is swallowed so closing is never blocked.
+    ''' skipped and the window stays open. Any exception is swallowed so closing is never blocked.
     ''' </summary>
     Private Sub RecordEditForm11_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -70,6 +70,8 @@ Public NotInheritable Class RecordEditForm11
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         Call SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
