@@ -98,7 +98,7 @@ Public NotInheritable Partial Class RecordEditForm8
                     grdView.CloseEditor()
                     ' A Yes answer saves without refreshing. Cancel keeps the form open, and No
                     ' closes it and discards changes.
-                    If grdView.UpdateCurrentRow() Then SaveData(False)
+                    If grdView.UpdateCurrentRow() Then SaveData(False) Else e.Cancel = True
                 Case DialogResult.Cancel
                     e.Cancel = True
             End Select
