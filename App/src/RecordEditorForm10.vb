@@ -67,8 +67,8 @@ Public NotInheritable Class RecordEditorForm10
                 If Result = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' Closing saves without a reload. If UpdateCurrentRow fails validation,
-                    ' nothing is saved and the form still closes.
-                    If GridView.UpdateCurrentRow() Then Save_Click(False)
+                    ' nothing is saved and the form stays open.
+                    If GridView.UpdateCurrentRow() Then Save_Click(False) Else e.Cancel = True
                 ElseIf Result = Windows.Forms.DialogResult.Cancel Then
                     ' Cancel is the only answer that keeps the form open. Any exception is
                     ' swallowed, so closing goes ahead.
