@@ -79,7 +79,7 @@ Public NotInheritable Class RecordEditorForm11
             If otved = DialogResult.Yes Then
                 RecordGridView.CloseEditor()
                 ' Passing False skips the reload, because the form is closing anyway.
-                If RecordGridView.UpdateCurrentRow Then SaveChanges(False)
+                If RecordGridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
             ElseIf otved = DialogResult.Cancel Then
                 e.Cancel = True
             End If
