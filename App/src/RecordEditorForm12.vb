@@ -80,7 +80,7 @@ Public NotInheritable Class RecordEditorForm12
                 If answer = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' The reload is skipped because the form is about to close.
-                    If GridView.UpdateCurrentRow Then SaveChanges(False)
+                    If GridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
 
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
