@@ -83,7 +83,7 @@ Public NotInheritable Class RecordEditorForm13
                     GridView.CloseEditor()
                     ' CloseEditor commits the cell being edited first. Passing False skips the
                     ' reload because the form is closing.
-                    If GridView.UpdateCurrentRow() Then SaveChanges(False)
+                    If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = 2 Then
                     e.Cancel = True
                 End If
