@@ -117,12 +117,13 @@ Public Class RecordEditorForm16
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(" Data sudah di ubah, Simpan ? "), TranslationModule.Translate("Konfirmasi Simpan"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.Yes Then
                     ' CloseEditor commits the open cell. UpdateCurrentRow then runs ValidateRow.
-                    ' If validation fails, the save is skipped and the form still closes, because
-                    ' e.Cancel stays False.
+                    ' If validation fails, the save is skipped and the form stays open.
                     RecordView.CloseEditor()
                     If RecordView.UpdateCurrentRow Then
                         ' No reload is needed because the form is closing.
                         Save(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     ' Only Cancel keeps the form open. No closes it and drops the edits.
