@@ -78,7 +78,7 @@ Public NotInheritable Class RecordEditorForm17
                     ' Commit the open cell editor first so the typed value is part of the row. If
                     ' UpdateCurrentRow fails validation, nothing is saved.
                     DataView.CloseEditor()
-                    If DataView.UpdateCurrentRow Then Call ItemEdit(False)
+                    If DataView.UpdateCurrentRow Then Call ItemEdit(False) Else e.Cancel = True
                 ElseIf Result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
