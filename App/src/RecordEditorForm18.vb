@@ -126,6 +126,8 @@ Public NotInheritable Class RecordEditorForm18
                     Me.GetDataView.CloseEditor()
                     If Me.GetDataView.UpdateCurrentRow Then
                         pol(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf dr = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
