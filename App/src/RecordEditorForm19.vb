@@ -109,6 +109,8 @@ Public NotInheritable Class RecordEditorForm19
                     If Me.GridView.UpdateCurrentRow Then
                         ' False skips the reload, since the form is closing anyway.
                         SaveNewDataFromGrid(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf ms = System.Windows.Forms.DialogResult.Cancel Then
