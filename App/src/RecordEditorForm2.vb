@@ -139,7 +139,7 @@ Partial Public NotInheritable Class RecordEditorForm2
 					' and in that case SaveRecords is not called. SaveRecords runs with reload
 					' False, so no reload follows the save on close.
 					DataView.CloseEditor()
-					If DataView.UpdateCurrentRow() Then SaveRecords(False)
+					If DataView.UpdateCurrentRow() Then SaveRecords(False) Else e.Cancel = True
 				ElseIf result = System.Windows.Forms.DialogResult.Cancel Then
 					e.Cancel = True
 				End If
