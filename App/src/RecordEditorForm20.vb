@@ -53,9 +53,9 @@ Partial Public NotInheritable Class RecordEditorForm20
                     Case DialogResult.Yes
                         gridView1.CloseEditor()
                         ' UpdateCurrentRow returns False when ValidateRow rejects the row. Nothing
-                        ' is saved then and the form still closes. No reload is requested because
+                        ' is saved then and the form stays open. No reload is requested because
                         ' the form is going away.
-                        If gridView1.UpdateCurrentRow Then zapisz(False)
+                        If gridView1.UpdateCurrentRow Then zapisz(False) Else e.Cancel = True
                     Case DialogResult.Cancel : e.Cancel = True
                 End Select
             End If
