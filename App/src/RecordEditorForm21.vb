@@ -69,6 +69,8 @@ Public NotInheritable Class RecordEditorForm21
                         Me.GridviewMain.CloseEditor()
                         If Me.GridviewMain.UpdateCurrentRow() Then
                             kayıt(False)
+                        Else
+                            e.Cancel = True
                         End If
                     Case DialogResult.Cancel
                         e.Cancel = True
