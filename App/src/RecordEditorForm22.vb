@@ -165,9 +165,9 @@ Public Class RecordEditorForm22
                 If Answer = System.Windows.Forms.DialogResult.Yes Then
                     DataView.CloseEditor()
                     ' UpdateCurrentRow returns False when row validation fails. In that case
-                    ' nothing is saved, yet the close still goes ahead. Reload is False because
+                    ' nothing is saved and the close is cancelled. Reload is False because
                     ' the form is closing anyway.
-                    If DataView.UpdateCurrentRow() Then Save_Click(False)
+                    If DataView.UpdateCurrentRow() Then Save_Click(False) Else e.Cancel = True
                 ElseIf Answer = System.Windows.Forms.DialogResult.Cancel Then
                     ' Only Cancel keeps the form open. No closes it and drops the pending edits
                     ' and queued deletions.
