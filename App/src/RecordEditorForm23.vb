@@ -83,8 +83,8 @@ Public Class RecordEditorForm23
                 If sonuc = Windows.Forms.DialogResult.Yes Then
                     Me.GridView.CloseEditor()
                     ' The save is done without a reload, since the window is closing. If the
-                    ' current row fails validation, nothing is saved and the window still closes.
-                    If Me.GridView.UpdateCurrentRow() Then esitle(False)
+                    ' current row fails validation, nothing is saved and the window stays open.
+                    If Me.GridView.UpdateCurrentRow() Then esitle(False) Else e.Cancel = True
                 ElseIf sonuc = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
