@@ -101,6 +101,8 @@ Public Class RecordEditorForm3
                     If MainGridView.UpdateCurrentRow() Then
                         ' No reload, since the form is closing.
                         SaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf valuess = MsgBoxResult.Cancel Then
                     e.Cancel = True
