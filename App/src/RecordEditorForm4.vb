@@ -119,10 +119,12 @@ Public NotInheritable Class RecordEditorForm4
                     MainView.CloseEditor()
 
                     ' UpdateCurrentRow returns False when the focused row fails ValidateRow;
-                    ' nothing is saved then, and the form still closes.
+                    ' nothing is saved then, and the form stays open.
                     If MainView.UpdateCurrentRow() Then
                         ' No reload here, because the form is closing.
                         Savechanges(False)
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
