@@ -85,9 +85,9 @@ Public NotInheritable Class RecordEditorForm5
                 If RetValInt = System.Windows.Forms.DialogResult.Yes Then
                     RecordGridView.CloseEditor()
                     ' CloseEditor commits the open cell and UpdateCurrentRow runs ValidateRow. If
-                    ' the row is rejected, nothing is saved and the close still goes ahead. The
+                    ' the row is rejected, nothing is saved and the close is cancelled. The
                     ' grid is not reloaded because the form is going away.
-                    If RecordGridView.UpdateCurrentRow() Then Call SaveChanges(False)
+                    If RecordGridView.UpdateCurrentRow() Then Call SaveChanges(False) Else e.Cancel = True
                 ElseIf RetValInt = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
