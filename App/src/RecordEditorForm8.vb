@@ -61,7 +61,7 @@ Public Class RecordEditorForm8
                 Dim Soru As Integer = CInt(DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2))
                 If Soru = Windows.Forms.DialogResult.Yes Then
                     DataGridView.CloseEditor()
-                    If DataGridView.UpdateCurrentRow() Then GuncelleGen(False)
+                    If DataGridView.UpdateCurrentRow() Then GuncelleGen(False) Else e.Cancel = True
                 ElseIf Soru = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
