@@ -211,8 +211,8 @@ Public NotInheritable Class RecordEditorForm9
                         Me.GridView.CloseEditor()
                         ' CloseEditor pushes the open cell's value into the row first. If row
                         ' validation fails, UpdateCurrentRow returns False and nothing is saved,
-                        ' but the form still closes.
-                        If Me.GridView.UpdateCurrentRow() Then SaveChanges(False)
+                        ' and the form stays open.
+                        If Me.GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                     Case DialogResult.Cancel
                         e.Cancel = True
                 End Select
