@@ -90,7 +90,7 @@ Public NotInheritable Class RecordGridForm
                     ' Yes closes the open editor first so the cell being edited is included. The
                     ' save runs only if the current row passes validation. Passing False saves
                     ' without reloading a grid that is about to go away.
-                    If DataView.UpdateCurrentRow() Then Language(False)
+                    If DataView.UpdateCurrentRow() Then Language(False) Else e.Cancel = True
                 ElseIf jawab = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No closes it and discards pending edits and
                     ' deletions.
