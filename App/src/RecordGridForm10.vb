@@ -72,6 +72,8 @@ Public NotInheritable Class RecordGridForm10
                     If gvArticoli.UpdateCurrentRow Then
                         ' False skips the reload because the form is closing.
                         ActionButtonSave(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf _answer = DialogResult.Cancel Then
                     e.Cancel = True
