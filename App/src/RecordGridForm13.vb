@@ -75,6 +75,8 @@ Public NotInheritable Class RecordGridForm13
                     ' closes.
                     If MainGridView.UpdateCurrentRow() Then
                         SaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf response = DialogResult.Cancel Then
                     e.Cancel = True
