@@ -96,7 +96,7 @@ Public NotInheritable Class RecordGridForm14
                         ' UpdateCurrentRow returns False when the focused row fails ValidateRow,
                         ' and then nothing is saved. False is passed so the grid is not reloaded
                         ' while the form closes.
-                        If Me.DataView.UpdateCurrentRow Then SaveChanges(False)
+                        If Me.DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                     Case Windows.Forms.DialogResult.Cancel
                         ' Cancel keeps the form open. Answering No closes it and discards pending
                         ' edits and deletions. Any exception in this handler also lets the close
