@@ -131,9 +131,11 @@ Partial Public NotInheritable Class RecordGridForm15
                 If intResponse = MsgBoxResult.Yes Then 'Yes was clicked
                     gridView1.CloseEditor()
                     ' UpdateCurrentRow fires ValidateRow and returns False for an invalid row, so
-                    ' nothing is saved and the window still closes.
+                    ' nothing is saved and the window stays open.
                     If gridView1.UpdateCurrentRow Then
                         act_data(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf intResponse = MsgBoxResult.Cancel Then
                     e.Cancel = True
