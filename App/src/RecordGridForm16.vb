@@ -83,6 +83,8 @@ Public NotInheritable Class RecordGridForm16
                         ' Passes False because the form is closing, so reloading the grid would be
                         ' wasted.
                         Me.SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = 2 Then
                     e.Cancel = True
