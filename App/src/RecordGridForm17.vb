@@ -102,6 +102,8 @@ Public NotInheritable Class RecordGridForm17
                     gridView.CloseEditor()
                     If gridView.UpdateCurrentRow Then
                         FillGrid(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
