@@ -76,6 +76,8 @@ Public NotInheritable Class RecordGridForm18
                     Me.MainGridView.CloseEditor()
                     If Me.MainGridView.UpdateCurrentRow Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf re = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
