@@ -83,6 +83,8 @@ Public NotInheritable Class RecordGridForm19
                     If Me.DataView.UpdateCurrentRow Then
                         ' No reload, since the form is closing.
                         Event_Save(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf Result = MsgBoxResult.Cancel Then
                     ' Only Cancel keeps the form open. No closes it and drops the pending edits.
