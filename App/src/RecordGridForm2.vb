@@ -88,7 +88,7 @@ Public NotInheritable Class RecordGridForm2
                     GridView.CloseEditor()
                     ' UpdateCurrentRow returns False when the current row fails validation, and
                     ' then nothing is saved. False means no reload, because the form is closing.
-                    If GridView.UpdateCurrentRow Then Call kaydet(False)
+                    If GridView.UpdateCurrentRow Then Call kaydet(False) Else e.Cancel = True
                 ElseIf SilDonus = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
