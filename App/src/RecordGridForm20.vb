@@ -89,7 +89,7 @@ Public NotInheritable Class RecordGridForm20
                         ' edited value. If validation fails, nothing is saved and closing
                         ' continues.
                         GridView.CloseEditor()
-                        If GridView.UpdateCurrentRow Then UlozZmeny(False)
+                        If GridView.UpdateCurrentRow Then UlozZmeny(False) Else e.Cancel = True
                     ElseIf ast = DialogResult.Cancel Then
                         e.Cancel = True
                     End If
