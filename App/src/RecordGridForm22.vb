@@ -89,7 +89,7 @@ Public NotInheritable Class RecordGridForm22
                         ' UpdateCurrentRow returns False when the current row fails ValidateRow,
                         ' and then nothing is saved. Passing False skips the reload because the
                         ' form is closing.
-                        If gvPIC.UpdateCurrentRow() Then subSave(False)
+                        If gvPIC.UpdateCurrentRow() Then subSave(False) Else e.Cancel = True
                     Case DialogResult.Cancel
                         ' Cancel keeps the form open with its edits intact.
                         e.Cancel = True
