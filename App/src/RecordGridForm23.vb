@@ -74,11 +74,13 @@ Public NotInheritable Class RecordGridForm23
                 Dim answer = XtraMessageBox.Show(TranslationModule.Translate("Yapılan değişiklikler kaydedilsin mi?"), TranslationModule.Translate("İşlem Onayı"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = System.Windows.Forms.DialogResult.Yes Then
                     MainView.CloseEditor()
-                    ' If the current row fails validation, SaveChanges is skipped and the close
-                    ' still goes ahead unless Cancel was chosen.
+                    ' If the current row fails validation, SaveChanges is skipped and the close is
+                    ' cancelled.
                     If MainView.UpdateCurrentRow() Then
                         ' Saves without reloading because the form is closing.
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
