@@ -77,7 +77,7 @@ Public NotInheritable Class RecordGridForm24
                     Me.GridView.CloseEditor()
                     ' The open editor is pushed into the row first. The save runs only if the row
                     ' passes validation, and it does not reload because the form is closing.
-                    If Me.GridView.UpdateCurrentRow() Then SaveGridTable(False)
+                    If Me.GridView.UpdateCurrentRow() Then SaveGridTable(False) Else e.Cancel = True
                 ElseIf result = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
