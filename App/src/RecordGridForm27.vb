@@ -71,10 +71,12 @@ Public NotInheritable Class RecordGridForm27
                 Dim answer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Data pada form ini telah berubah, apakah ingin disimpan terlebih dahulu sebelum menutup form?"), TranslationModule.Translate("Konfirmasi Simpan Sebelum Menutup"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If (answer = DialogResult.Yes) Then
                     DataView.CloseEditor()
-                    ' If the focused row fails validation, nothing is saved and the close still
-                    ' goes ahead, because e.Cancel stays False.
+                    ' If the focused row fails validation, nothing is saved and the close is
+                    ' cancelled.
                     If (DataView.UpdateCurrentRow()) Then
                         SaveGridChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf (answer = DialogResult.Cancel) Then
                     e.Cancel = True
