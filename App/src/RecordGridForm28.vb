@@ -70,10 +70,12 @@ Public NotInheritable Class RecordGridForm28
 
                 If dr = DialogResult.[Yes] Then
                     RecordGridView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved and the close still
-                    ' goes ahead.
+                    ' If the current row fails validation, nothing is saved and the close is
+                    ' cancelled.
                     If RecordGridView.UpdateCurrentRow Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf dr = DialogResult.Cancel Then
                     e.Cancel = True
