@@ -93,11 +93,13 @@ Public Class RecordGridForm29
                                         TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If vabla = DialogResult.Yes Then
                     ' CloseEditor commits the open cell, and UpdateCurrentRow commits the row. If
-                    ' row validation fails, nothing is saved and the form still closes. False
+                    ' row validation fails, nothing is saved and the form stays open. False
                     ' skips the reload because the form is going away.
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         ZwxSaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf vabla = DialogResult.Cancel Then
                     e.Cancel = True
