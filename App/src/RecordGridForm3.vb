@@ -105,11 +105,11 @@ Public NotInheritable Class RecordGridForm3
                 Dim dr As DialogResult = XtraMessageBox.Show(TranslationModule.Translate("هل تريد بالتأكيد حفظ التغييرات ؟"), TranslationModule.Translate("Save Changes"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If dr = vbYes Then
                     ' CloseEditor posts the value still in the cell editor. UpdateCurrentRow then
-                    ' validates the row. If validation fails, nothing is saved and the close still
-                    ' goes ahead.
+                    ' validates the row. If validation fails, nothing is saved and the close is
+                    ' cancelled.
                     RecordGridView.CloseEditor()
                     ' Passes False so the closing form is not reloaded.
-                    If RecordGridView.UpdateCurrentRow() Then Save_Data(False)
+                    If RecordGridView.UpdateCurrentRow() Then Save_Data(False) Else e.Cancel = True
                 ElseIf dr = vbCancel Then
                     e.Cancel = True
                 End If
