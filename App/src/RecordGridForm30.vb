@@ -71,7 +71,7 @@ Public NotInheritable Class RecordGridForm30
                 If result = DialogResult.Yes Then
                     RecordView.CloseEditor()
                     ' The save runs only if the row being edited passes ValidateRow.
-                    If RecordView.UpdateCurrentRow() Then SaveChanges(False)
+                    If RecordView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
