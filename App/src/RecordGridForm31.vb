@@ -80,9 +80,8 @@ Public NotInheritable Class RecordGridForm31
                 If answer = DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' CloseEditor commits the open cell first. If UpdateCurrentRow returns False,
-                    ' nothing is saved and the close still goes ahead, because e.Cancel stays
-                    ' unset.
-                    If GridView.UpdateCurrentRow() Then SaveChanges(False)
+                    ' nothing is saved and the close is cancelled.
+                    If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel keeps the form open with its edits and deletions still pending.
                     e.Cancel = True
