@@ -91,6 +91,8 @@ Public NotInheritable Class RecordGridForm62
                     If (Me.GridView.UpdateCurrentRow() = True) Then
                         ' There is no reload here because the form is closing.
                         SaveData(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf msgresult = DialogResult.Cancel Then
                     e.Cancel = True
