@@ -68,11 +68,13 @@ Public NotInheritable Class RecordGridForm63
                 Dim answer As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Сохранить изменения?"), TranslationModule.Translate("Сохранить изменения?"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = 6 Then
                     ' CloseEditor and UpdateCurrentRow commit the cell being edited. If the row
-                    ' fails validation, the save is skipped and the form still closes.
+                    ' fails validation, the save is skipped and the form stays open.
                     DataGridView.CloseEditor()
                     If DataGridView.UpdateCurrentRow Then
                         ' False means no reload, because the form is closing.
                         Call SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = 2 Then
                     e.Cancel = True
