@@ -103,6 +103,8 @@ Public NotInheritable Class ReferenceDataForm
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf msgRes = DialogResult.Cancel Then
                     e.Cancel = True
