@@ -101,6 +101,8 @@ Public NotInheritable Class RewardGridForm
                         ' If UpdateCurrentRow fails because the current row is invalid, nothing is
                         ' saved.
                         SaveGrid(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' ביטול סגירת חלון
