@@ -74,6 +74,8 @@ Public Class RowEditorForm
                     If GridView.UpdateCurrentRow() Then
                         ' False skips the reload, since the form is closing.
                         MsgUpdateDGSaveOrExit(False)
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf dnans = System.Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the form open with the edits intact.
