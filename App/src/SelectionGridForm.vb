@@ -62,6 +62,8 @@ Public NotInheritable Class SelectionGridForm
                     GridView.CloseEditor()
                     If GridView.UpdateCurrentRow Then
                         SaveData()
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf result = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
