@@ -54,7 +54,7 @@ Public NotInheritable Class SettingsForm5
                     ' UpdateCurrentRow returns False when row validation fails, and then nothing
                     ' is saved.
                     GridView.CloseEditor()
-                    If GridView.UpdateCurrentRow() Then UpdateDataTable(False)
+                    If GridView.UpdateCurrentRow() Then UpdateDataTable(False) Else e.Cancel = True
                 ElseIf (vCurrAnswer = DialogResult.Cancel) Then
                     e.Cancel = True
                 End If
