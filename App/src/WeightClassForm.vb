@@ -124,6 +124,8 @@ Public NotInheritable Class WeightClassForm
                         Me.SaveChanges(False)
 
 
+                    Else
+                        e.Cancel = True
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
