@@ -226,6 +226,8 @@ Public NotInheritable Class RecordListForm11
 
                 MyBase.Close()
 
+                Exit Sub
+
             End If
 
             ' These must run before ApplyColumnLayout, which reads myoculustable.
