@@ -59,6 +59,12 @@ Public NotInheritable Class RecordListForm
             AutoFilterCheckItem.Visibility = BarItemVisibility.Never
         End If
 
+        If btnPrint Then
+            ExportButtonItem.Visibility = BarItemVisibility.Always
+        Else
+            ExportButtonItem.Visibility = BarItemVisibility.Never
+        End If
+
     End Sub
 
 
