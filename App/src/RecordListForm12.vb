@@ -251,8 +251,9 @@ Public Class RecordListForm12
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The key passed is the focused row's value in the _strNameField column. With no
-            ' focused row or a null value, CInt throws and the catch swallows it. Finally still
-            ' closes the wait form.
+            ' focused row nothing opens. With a null value CInt throws and the catch swallows it.
+            ' Finally still closes the wait form.
+            If IsNothing(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns.ColumnByFieldName(_strNameField))) Then Return
             Dim srf As New MainForm8(False, _intMenuRight, _strNameField, CInt(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns.ColumnByFieldName(_strNameField))), GridControl, GridView, _strOldTableName)
             Call Me.AddOwnedForm(srf)
             srf.Show()
