@@ -236,7 +236,8 @@ Public NotInheritable Class RecordListForm15
 
 
             ' The editor opens only if the focused row's key value converts with CInt. With no
-            ' focused row or a non-numeric key, the conversion throws and no editor is shown.
+            ' focused row no editor is shown, and a non-numeric key makes the conversion throw.
+            If IsNothing(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns.ColumnByFieldName(KeyColumn))) Then Return
             Dim Dediting As New RecordEditorForm14(False, PermissionId, KeyColumn, CInt(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns.ColumnByFieldName(KeyColumn))), DataGrid, MainGridView, WinName)
             AddOwnedForm(Dediting)
             Dediting.Show()
