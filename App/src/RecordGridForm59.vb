@@ -213,8 +213,6 @@ Public NotInheritable Class RecordGridForm59
             ' The data is replaced in full from selectQuery on each call. Finally closes the wait
             ' form even if the fill fails.
             DataGrid.DataSource = DataAccess2.FillDataTable(selectQuery, CallerVerifier.GetString2(-1144099859))
-        Catch ex As Exception
-            Throw
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
