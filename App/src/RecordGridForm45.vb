@@ -140,11 +140,8 @@ Public Class RecordGridForm45
                     ' fails, in which case nothing is saved.
                     If DataGridView.UpdateCurrentRow Then
                         ' Richiama il salvataggio delle modifiche
-                        Dim salvatoPrima As Boolean = caricamentoFatto
-                        caricamentoFatto = False
                         Save_Dati(False)
-                        If Not caricamentoFatto Then e.Cancel = True
-                        caricamentoFatto = caricamentoFatto Or salvatoPrima
+                        If GridHelper.HasPendingChangesOrDeletions(DataGridView, _DeletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
