@@ -107,13 +107,8 @@ Public Class RecordGridForm46
                     ' UpdateCurrentRow runs ValidateRow; if the row is rejected or the save does not
                     ' succeed, nothing is saved and the form stays open.
                     If GridView.UpdateCurrentRow() Then
-                        Dim previouslySaved As Boolean = dataSaved
-                        dataSaved = False
                         Save_Click(False)
-                        If Not dataSaved Then
-                            dataSaved = previouslySaved
-                            e.Cancel = True
-                        End If
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
