@@ -17,7 +17,6 @@ Public NotInheritable Class RecordGridForm47
     Private _changed As List(Of String) = New List(Of String)
     Private _Slownik As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Private _parent_value As String
-    Private _saveSucceeded As Boolean
 
     ''' <summary>
     ''' A focus_value of "-1" focuses no row, and an empty parent_value shows all rows.
@@ -72,7 +71,7 @@ Public NotInheritable Class RecordGridForm47
                     ' open.
                     If GridView.UpdateCurrentRow Then
                         SaveChanges(False)
-                        If Not _saveSucceeded Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, _changed) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -225,9 +224,7 @@ Public NotInheritable Class RecordGridForm47
             ' The button stays disabled while saving so a second click cannot start another save.
             ' Finally re-enables it even after an error.
             SaveItem.Enabled = False
-            _saveSucceeded = False
             If GridHelper.SaveModifiedGridRows(Me, GridView, _SQL_SOURCE, _NazwaEtykiety, _KeyField, _carg, _Columns, _DefaultCaptions, _changed, Nothing, Nothing, False) Then
-                _saveSucceeded = True
                 If reload Then
                     LoadData()
                 End If
