@@ -60,7 +60,6 @@ Public NotInheritable Class RecordGridForm48
   ''' </summary>
   Dim Lock As Integer = 0
   Dim SavdRes As Boolean = False
-  Dim SaveFailed As Boolean = False
 
   ''' <summary>
   ''' Set when access is denied, so that closing skips the save prompt.
@@ -130,7 +129,7 @@ Public NotInheritable Class RecordGridForm48
           If GridView.UpdateCurrentRow() Then
             ' There is no reload here because the form is closing.
             SaveChanges(False)
-            If SaveFailed Then e.Cancel = True
+            If GridHelper.HasPendingChangesOrDeletions(GridView, Plock) Then e.Cancel = True
           Else
             e.Cancel = True
           End If
@@ -297,7 +296,6 @@ Public NotInheritable Class RecordGridForm48
       ' Disabling the item blocks a second save while this one runs. Finally re-enables it even
       ' when the save throws.
       SaveItem.Enabled = False
-      SaveFailed = False
 
       ' SavdRes turns True only on a successful save. FormClosed refreshes the calling lookup and
       ' repository only in that case.
@@ -308,7 +306,6 @@ Public NotInheritable Class RecordGridForm48
         End If
       End If
     Catch ex As Exception
-      SaveFailed = True
       GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     Finally
       SaveItem.Enabled = True
