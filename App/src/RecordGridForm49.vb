@@ -112,12 +112,13 @@ Partial Public Class RecordGridForm49
                     ' UpdateCurrentRow commits it. If row validation fails, nothing is saved and
                     ' the form stays open.
                     MainView.CloseEditor()
-                    Dim savedBefore As Boolean = dataSaved
-                    dataSaved = False
                     ' Passes False because a reload is pointless while the form is closing.
-                    If MainView.UpdateCurrentRow Then SaveChanges(False)
-                    If dataSaved = False Then e.Cancel = True
-                    dataSaved = dataSaved Or savedBefore
+                    If MainView.UpdateCurrentRow Then
+                        SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, deletedIds) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
