@@ -113,11 +113,8 @@ Public NotInheritable Class RecordGridForm50
                     ' is saved. Mentes(False) skips the reload because the form is closing.
                     ' Closing is cancelled when the row is rejected or the save does not succeed.
                     If GridView.UpdateCurrentRow Then
-                        Dim korabbiValtozas As Boolean = ValtozasTortent
-                        ValtozasTortent = False
                         Mentes(False)
-                        If Not ValtozasTortent Then e.Cancel = True
-                        ValtozasTortent = ValtozasTortent Or korabbiValtozas
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, TorlesLista) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
