@@ -75,11 +75,12 @@ Public NotInheritable Class RecordGridForm57
                     ' The open cell editor must be committed first, otherwise its value would not
                     ' reach the row being validated.
                     GridView.CloseEditor()
-                    Dim changedBefore As Boolean = isDataChanged
-                    isDataChanged = False
-                    If GridView.UpdateCurrentRow Then SaveData(False)
-                    If Not isDataChanged Then e.Cancel = True
-                    isDataChanged = isDataChanged Or changedBefore
+                    If GridView.UpdateCurrentRow Then
+                        SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, deletedRows) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
