@@ -40,7 +40,6 @@ Public NotInheritable Class RecordGridForm58
     Private CrFcRefresh As Boolean = False
     Private _deletedList As New List(Of String)
     Private _needsave As Boolean = False
-    Private _saveFailed As Boolean = False
 
     ''' <summary>
     ''' NmFCFilter names the key column used for focusing, deleting and the post-save lookup.
@@ -116,7 +115,7 @@ Public NotInheritable Class RecordGridForm58
                         If RecordView.UpdateCurrentRow Then
                             ' No reload here because the form is closing.
                             SaveData(False)
-                            If _saveFailed Then e.Cancel = True
+                            If GridHelper.HasPendingChangesOrDeletions(Me.RecordView, lisGridDeleted) Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
@@ -261,10 +260,8 @@ Public NotInheritable Class RecordGridForm58
     Private Sub SaveData(pRefreshForm As Boolean)
         Try
             ' Disabled during the save. Finally re-enables it even if the save throws.
-            _saveFailed = True
             UpdateItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, Me.RecordView, tbl, CrSqTable, Txfilterrowref, tblSetting, lisColHead, lisGridEditable, lisGridDeleted, Nothing, Nothing, False) Then
-                _saveFailed = False
                 CrFcRefresh = True
                 ' Reload only when asked. The close path passes False.
                 If pRefreshForm Then LoadData()
