@@ -117,13 +117,8 @@ Public NotInheritable Class RecordListForm20
                         Me.GridView1.CloseEditor()
                         If Me.GridView1.UpdateCurrentRow() Then
                             ' No reload, since the form is about to close.
-                            Dim wasSaved As Boolean = _isDirtyFlagSet
-                            _isDirtyFlagSet = False
                             SaveData(False)
-                            If Not _isDirtyFlagSet Then
-                                e.Cancel = True
-                            End If
-                            _isDirtyFlagSet = _isDirtyFlagSet Or wasSaved
+                            If GridHelper.HasPendingChangesOrDeletions(Me.GridView1, _selectedKeyFlds) Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
