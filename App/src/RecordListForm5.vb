@@ -94,11 +94,12 @@ Public NotInheritable Class RecordListForm5
 
                         ' Commits the open cell first. The save runs only if the focused row
                         ' passes ValidateRow, and it does not reload because the form is closing.
-                        Dim savedBefore As Boolean = savedChanges
-                        savedChanges = False
-                        If DataView.UpdateCurrentRow() Then SaveChanges(False)
-                        If Not savedChanges Then e.Cancel = True
-                        savedChanges = savedChanges Or savedBefore
+                        If DataView.UpdateCurrentRow() Then
+                            SaveChanges(False)
+                            If GridHelper.HasPendingChangesOrDeletions(DataView, deletedIds) Then e.Cancel = True
+                        Else
+                            e.Cancel = True
+                        End If
                     Case DialogResult.Cancel
                         e.Cancel = True
                 End Select
