@@ -69,7 +69,6 @@ Public NotInheritable Class RecordListForm6
     ''' untouched.
     ''' </summary>
     Dim IsNewRowAdded As Boolean = False
-    Dim SaveFailed As Boolean = False
 #End Region
 
     Private Sub Detail_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -104,7 +103,7 @@ Public NotInheritable Class RecordListForm6
                     ' The form is closing, so the grid is saved without being reloaded.
                     If DataGridView.UpdateCurrentRow() Then
                         Detail_Save(False)
-                        If SaveFailed Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(DataGridView, NewRowsToInsert) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -241,11 +240,9 @@ Public NotInheritable Class RecordListForm6
 
     Private Sub Detail_Save(ByVal LoadData As Boolean)
         Try
-            SaveFailed = True
             ' Disabled for the whole save so a second click cannot start an overlapping save.
             CommitRowItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, DataGridView, ETKTabloAdi, SelectQuery, IDCol, TableSettings, ColumnNames, ColumnDefaultValues, NewRowsToInsert, Nothing, Nothing, False) Then
-                SaveFailed = False
                 ' Set on any successful save, whether it inserted, updated or deleted rows.
                 IsNewRowAdded = True
                 If LoadData Then Detail_GetData()
