@@ -21,7 +21,6 @@ Public NotInheritable Class RecordListForm7
     Dim mfkToHideColumnsName As New List(Of String)
     Dim mDelRows As New List(Of String)
     Dim mAbilitaDelete As Boolean = True
-    Dim mSalvataggioOk As Boolean = False
     Dim RepositoryItemLookUpEdit1 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Public FocusedRowId As Integer
 
@@ -63,7 +62,7 @@ Public NotInheritable Class RecordListForm7
                     '+++ Esegue l'Aggiornamento o Insert nel Database dopo il Confirm
                     If GridView.UpdateCurrentRow() = True Then
                         SalvaDati(False)
-                        If Not mSalvataggioOk Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, mDelRows) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -235,9 +234,7 @@ Public NotInheritable Class RecordListForm7
             ' Disabled during the save so a second click cannot start another one. The Finally
             ' block always re-enables it.
             SaveItem.Enabled = False
-            mSalvataggioOk = False
             If GridHelper.SaveModifiedGridRows(Me, GridView, mNomeTabella, mWhereBase, mKey, mTable, mTableColumnsName, mfkHideColumnsName, mDelRows, Nothing, Nothing, False) Then
-                mSalvataggioOk = True
                 ' Reloads only after a successful save and only when asked to. The close path
                 ' passes False.
                 If ricarica Then Form_LoadDati()
