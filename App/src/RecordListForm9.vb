@@ -93,15 +93,14 @@ Public NotInheritable Class RecordListForm9
                     ' Closing the editor and committing the current row first keeps the last typed
                     ' value in the save; a row that fails validation blocks the save.
                     GridView.CloseEditor()
-                    Dim savedBefore As Boolean = apakahData
-                    apakahData = False
                     If GridView.UpdateCurrentRow() = True Then
                         ' No reload here because the form is closing.
                         SaveData(False)
+                        ' A save that does not complete keeps the form open with the changes.
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, clProsesData) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
-                    ' A save that does not complete keeps the form open with the changes.
-                    If Not apakahData Then e.Cancel = True
-                    apakahData = apakahData Or savedBefore
                 ElseIf hasil = Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the form open; No closes it and drops the changes.
                     e.Cancel = True
