@@ -92,11 +92,12 @@ Public Class RecordPickerForm
                     ' if the row passes ValidateRow, and it does not reload because the form is
                     ' closing.
                     GridView1.CloseEditor()
-                    Dim wasUpdated As Boolean = _updatedId
-                    _updatedId = False
-                    If GridView1.UpdateCurrentRow() Then CheckConns(False)
-                    If Not _updatedId Then e.Cancel = True
-                    _updatedId = _updatedId Or wasUpdated
+                    If GridView1.UpdateCurrentRow() Then
+                        CheckConns(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView1, _sColsDeleted) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf button = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
