@@ -26,7 +26,6 @@ Public NotInheritable Class RecordsForm11
     Dim _idxPurchase As Integer = 0
 
     Dim _result As Boolean = False
-    Dim _saved As Boolean = False
     Dim _batal As Boolean = False
 
     Dim _rButtonEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
@@ -106,7 +105,7 @@ Public NotInheritable Class RecordsForm11
                         If DataView.UpdateCurrentRow Then
                             ' No refresh here because the form is closing.
                             SaveData(False)
-                            If Not _saved Then e.Cancel = True
+                            If GridHelper.HasPendingChangesOrDeletions(DataView, _tabel_detail_po) Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
@@ -281,10 +280,8 @@ Public NotInheritable Class RecordsForm11
             ' Disabled while saving so a second click cannot start another save. Finally
             ' re-enables it even when the save fails.
             SaveItem.Enabled = False
-            _saved = False
             If GridHelper.SaveModifiedGridRows(Me, DataView, _idx, _where_tabel, _kode, _tipe, _detail_po, _list_id_detail, _tabel_detail_po, Nothing, Nothing, False) Then
                 _result = True
-                _saved = True
                 If refresh Then
                     munculData()
                 End If
