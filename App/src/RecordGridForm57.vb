@@ -158,8 +158,6 @@ Public NotInheritable Class RecordGridForm57
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             deletedRows.Clear()
             GridControl.DataSource = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
-        Catch ex As Exception
-            Throw
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
