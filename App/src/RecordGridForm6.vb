@@ -25,7 +25,6 @@ Public NotInheritable Class RecordGridForm6
     Private _ListOldFinds As New List(Of String)
     Private _Repositoryundeleted As RepositoryItemLookUpEdit
     Private _IsClose As Boolean = False
-    Private _lastSaveOk As Boolean = False
     Private _LookUpValue As New RepositoryItemLookUpEdit()
 
     ''' <summary>
@@ -64,9 +63,12 @@ Public NotInheritable Class RecordGridForm6
                     RecordsView.CloseEditor()
                     ' Saves only if the edited row passes ValidateRow. False skips the reload
                     ' because the form is closing.
-                    _lastSaveOk = False
-                    If RecordsView.UpdateCurrentRow() Then SaveChanges(False)
-                    If Not _lastSaveOk Then e.Cancel = True
+                    If RecordsView.UpdateCurrentRow() Then
+                        SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordsView, _ListOldFinds) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf x = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -204,7 +206,6 @@ Public NotInheritable Class RecordGridForm6
             ' back on even after an error.
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, RecordsView, _MrName, _whereRecType, _keyFieldName, _tablelay, _arrayVisible, _arrayType, _ListOldFinds, Nothing, Nothing, False) Then
-                _lastSaveOk = True
                 ExportHelper.ShowCapacityWarning()
                 ' Only the toolbar and menu save pass True; the save on close passes False.
                 If rel Then
