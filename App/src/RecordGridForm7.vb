@@ -34,7 +34,6 @@ Public NotInheritable Class RecordGridForm7
     Public StoreId As Integer
     Public UserId As Integer
     Private IsGroupMode As Boolean
-    Private LastSaveSucceeded As Boolean
 
 
     ''' <summary>
@@ -80,9 +79,12 @@ Public NotInheritable Class RecordGridForm7
                 Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     RecordsView.CloseEditor()
-                    LastSaveSucceeded = False
-                    If RecordsView.UpdateCurrentRow() Then SaveChanges(False)
-                    If Not LastSaveSucceeded Then e.Cancel = True
+                    If RecordsView.UpdateCurrentRow() Then
+                        SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordsView, DeletedKeys) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -355,7 +357,6 @@ Public NotInheritable Class RecordGridForm7
             ' re-enables it even after an error.
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, RecordsView, TableName, BaseQuery, KeyColumn, ColumnInfo, GridColumns, OldValues, DeletedKeys, Nothing, Nothing, False) Then
-                LastSaveSucceeded = True
                 ' The reload happens only when the save reports success, so failed rows stay
                 ' visible for correction.
                 If reload Then LoadData()
