@@ -26,7 +26,6 @@ Public Class RecordGridForm8
    Dim _auxList2 As New List(Of String)
    Dim _lookUpEditItem As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit ' editor
    Dim _update As Boolean = False
-   Dim _saveFailed As Boolean = False
    ''' <summary>
    ''' konstruktor
    ''' </summary>
@@ -100,7 +99,7 @@ Public Class RecordGridForm8
                ' False means the grid is not reloaded after saving, because the form is closing.
                If GridView.UpdateCurrentRow Then
                   UpdateRecord(False)
-                  If _saveFailed Then e.Cancel = True
+                  If GridHelper.HasPendingChangesOrDeletions(GridView, _rowData) Then e.Cancel = True
                Else
                   e.Cancel = True
                End If
@@ -251,10 +250,8 @@ Public Class RecordGridForm8
          ' The button is disabled to block a second save while one is running. Finally re-enables
          ' it even when saving throws.
          SaveItem.Enabled = False
-         _saveFailed = True
          If GridHelper.SaveModifiedGridRows(Me, GridView, _IdTableName, _writeSql _
                                          , _FieldName, _tableInfo, _ColumnList, _dataColumnList, _rowData, Nothing, Nothing, False) Then
-            _saveFailed = False
             ExportHelper.ShowCapacityWarning()
             ' The data is reloaded only when called from the Save button, and only after a
             ' successful save.
