@@ -25,7 +25,6 @@ Public NotInheritable Class RecordListForm
     Dim likeTableColumns As List(Of String) = New List(Of String)
     Dim RepoChecked As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Dim formClosingAllowed As Boolean = False
-    Dim lastSaveSucceeded As Boolean = False
     Dim RepoCheckedValue As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
 
 
@@ -90,7 +89,7 @@ Public NotInheritable Class RecordListForm
                     RecordGridView.CloseEditor()
                     If RecordGridView.UpdateCurrentRow() Then
                         savingData(False)
-                        If Not lastSaveSucceeded Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(RecordGridView, deletedColumnNames) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -299,7 +298,6 @@ Public NotInheritable Class RecordListForm
             ' Disabled during the save so a second click cannot start an overlapping save. Finally
             ' re-enables it even after an exception.
             SaveButtonItem.Enabled = False
-            lastSaveSucceeded = False
             If GridHelper.SaveModifiedGridRows(
                                     Me,
                                     RecordGridView,
@@ -311,7 +309,6 @@ Public NotInheritable Class RecordListForm
                                     rowHandleChanged,
                                     deletedColumnNames,
                                     Nothing, Nothing, True) Then
-                lastSaveSucceeded = True
                 ' Reload happens only after a save that returned True. A failed save keeps the
                 ' user's edits in the grid.
                 If reloadLista Then
