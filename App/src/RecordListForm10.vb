@@ -31,7 +31,6 @@ Public NotInheritable Class RecordListForm10
     Private PersenPajak As Decimal
     Private HargaHitung As Decimal
     Private SkipEvents As Boolean = False
-    Private SimpanBerhasil As Boolean = False
 
     Public Sub New(PrNamaTabelCrud As String,
                    Optional PrKolomKunci As String = "Id",
@@ -83,7 +82,7 @@ Public NotInheritable Class RecordListForm10
                     ViewReporting.CloseEditor()
                     If ViewReporting.UpdateCurrentRow Then
                         TutupFormSetelahSimpan(False)
-                        If Not SimpanBerhasil Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(ViewReporting, FieldFilterValuesStruktur) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -299,11 +298,9 @@ Public NotInheritable Class RecordListForm10
             ' The save button is disabled for the duration of the save. The Finally block
             ' re-enables it even when saving fails.
             btnBaru.Enabled = False
-            SimpanBerhasil = False
             ' The save is given the idNota filter column and value set in Load, so these must stay
             ' in step with the WHERE clause there.
             If GridHelper.SaveModifiedGridRows(Me, ViewReporting, sqlTabelUtamaNamaTabel, sqlSelect, NamaKolomKunci, sqlTabelUtama, FieldView, FieldValuesSimpan, FieldFilterValuesStruktur, FilterKolom, FieldFilterValuesData, False) Then
-                SimpanBerhasil = True
                 If MuatUlang Then
                     MuatData()
                 End If
