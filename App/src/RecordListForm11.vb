@@ -52,8 +52,6 @@ Public NotInheritable Class RecordListForm11
 
     Private updateTableComplete As Boolean = False
 
-    Private saveHataVar As Boolean = False
-
     Private HatalandimYinede_KapatamadimAma_Calistirdim As Boolean = False
 
     ''' <summary>
@@ -147,7 +145,7 @@ Public NotInheritable Class RecordListForm11
                         ' the grid.
                         saveUpdata(False)
 
-                        If saveHataVar Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, deleteSourceRows) Then e.Cancel = True
 
                     Else
 
@@ -375,8 +373,6 @@ Public NotInheritable Class RecordListForm11
 
         Try
 
-            saveHataVar = True
-
             ' Disabled while saving to block a second save. Finally re-enables it even if the save
             ' throws.
             Me.SaveItem.Enabled = False
@@ -385,8 +381,6 @@ Public NotInheritable Class RecordListForm11
 
                 ' Read by FormClosed to refresh the calling lookup.
                 updateTableComplete = True
-
-                saveHataVar = False
 
                 If showGrid = True Then getirOtoGrid()
 
