@@ -31,7 +31,6 @@ Public NotInheritable Class RecordListForm16
     Private myRepControl As RepositoryItemLookUpEdit
     Private skipCloseCheck As Boolean = False
     Private userShow As Boolean
-    Private lastSaveOk As Boolean = False
 
     ''' <summary>
     ''' An empty t keeps the designer title. oLookUp and oRepLookUp are refreshed on close, and
@@ -91,7 +90,7 @@ Public NotInheritable Class RecordListForm16
                     ' that case, or when the save does not succeed, the form stays open.
                     If RecordGridView.UpdateCurrentRow() Then
                         SaveChanges(False)
-                        If Not lastSaveOk Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(RecordGridView, f_DeletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -221,9 +220,7 @@ Public NotInheritable Class RecordListForm16
             ' Save stays disabled while saving so it cannot start twice. Finally re-enables it
             ' even after an error.
             SaveItem.Enabled = False
-            lastSaveOk = False
             If GridHelper.SaveModifiedGridRows(Me, RecordGridView, tableName, f_SQL_SelectQuery, keyField, myDataStrOrgis, f_DataStr, f_OldValues, f_DeletedKeys, Nothing, Nothing, True) Then
-                lastSaveOk = True
                 ' Reload only after a successful save. On close, reload is False because the form
                 ' is going away.
                 If reload Then LoadData()
