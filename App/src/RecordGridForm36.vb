@@ -107,13 +107,8 @@ Public NotInheritable Class RecordGridForm36
                     dataView.CloseEditor()
                     If dataView.UpdateCurrentRow Then
                         ' No reload here because the form is about to close.
-                        Dim wasSaved As Boolean = isSaved
-                        isSaved = False
                         SaveGridData(False)
-                        If Not isSaved Then
-                            isSaved = wasSaved
-                            e.Cancel = True
-                        End If
+                        If GridHelper.HasPendingChangesOrDeletions(dataView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
