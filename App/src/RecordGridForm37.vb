@@ -110,12 +110,11 @@ Public NotInheritable Class RecordGridForm37
                     DataGridView.CloseEditor()
                     ' DataSaving runs only if the current row commits; ValidateRow can refuse it,
                     ' and then nothing is saved and the form stays open.
-                    Dim wasSaved As Boolean = LookUpFormIsClose
-                    LookUpFormIsClose = False
-                    If DataGridView.UpdateCurrentRow Then DataSaving(False)
-                    If Not LookUpFormIsClose Then
+                    If DataGridView.UpdateCurrentRow Then
+                        DataSaving(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataGridView, _listRowDelete) Then e.Cancel = True
+                    Else
                         e.Cancel = True
-                        LookUpFormIsClose = wasSaved
                     End If
                 ElseIf dialogResult = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
