@@ -114,11 +114,8 @@ Public NotInheritable Class RecordGridForm38
 
                         ' Passes False because the form is closing, so reloading the grid would be
                         ' wasted work.
-                        Dim savedBefore As Boolean = dataSaved
-                        dataSaved = False
                         SaveChanges(False)
-                        If Not dataSaved Then e.Cancel = True
-                        dataSaved = dataSaved OrElse savedBefore
+                        If GridHelper.HasPendingChangesOrDeletions(gridView, deletedKeys) Then e.Cancel = True
 
                     Else
                         e.Cancel = True
