@@ -71,13 +71,14 @@ Public Class RecordGridForm4
 
                 If rsl = DialogResult.Yes Then
                     RecordView.CloseEditor()
-                    Dim kaydedildi As Boolean = guncelleme
-                    guncelleme = False
                     ' The save runs only if the current row passes validation. Closing is
                     ' cancelled when the row is invalid or the save does not succeed.
-                    If RecordView.UpdateCurrentRow() Then Call Fradd_FormClosed(False)
-                    If Not guncelleme Then e.Cancel = True
-                    guncelleme = guncelleme Or kaydedildi
+                    If RecordView.UpdateCurrentRow() Then
+                        Call Fradd_FormClosed(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordView, degisen) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf rsl = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
