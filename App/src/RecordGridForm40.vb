@@ -26,7 +26,6 @@ Public NotInheritable Class RecordGridForm40
     ''' This holds the keys of rows removed from the grid until they are saved. LoadData empties it.
     ''' </summary>
     Private deletedRows As New List(Of String)
-    Private saveFailed As Boolean
     Private rupositoryLookUpEdit As New RepositoryItemLookUpEdit
     Private rupositoryLookUpEditSost As New RepositoryItemLookUpEdit
     ''' <summary>
@@ -81,7 +80,7 @@ Public NotInheritable Class RecordGridForm40
                     DataGridView.CloseEditor()
                     If DataGridView.UpdateCurrentRow Then
                         Call Me.SaveRows(False)
-                        If saveFailed Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(DataGridView, deletedRows) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -276,10 +275,8 @@ Public NotInheritable Class RecordGridForm40
     ''' </summary>
     Private Sub SaveRows(ByVal reload As Boolean)
         Try
-            saveFailed = True
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, DataGridView, tabella_db, sSelect, oDatabase_field, columnLists, columnNames, rowValues, deletedRows, Nothing, Nothing, False) Then
-                saveFailed = False
                 If reload Then LoadData()
             End If
         Catch ex As Exception
