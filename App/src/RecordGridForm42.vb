@@ -20,7 +20,6 @@ Public Class RecordGridForm42
     Dim ListaCamposGuardarPosic As New List(Of String)
     Dim ListaPosicion As New List(Of String)
     Dim ListaGrabar As New List(Of String)
-    Dim UltimaGrabacionOk As Boolean
     Dim RepositoryItemLkpEdit As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
     Dim RepositoryItemSLookUpEdit As New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
     Public ParentId As Integer
@@ -61,7 +60,7 @@ Public Class RecordGridForm42
                     If Me.MainGridView.UpdateCurrentRow() Then
                         'Grabo los datos
                         EventoClickGrabar(False)
-                        If Not UltimaGrabacionOk Then e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(Me.MainGridView, ListaGrabar) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -226,9 +225,7 @@ Public Class RecordGridForm42
             ' Disabling blocks only the bar button. F6 and the context menu call
             ' btnDevexGrabar_ItemClick directly.
             SaveItem.Enabled = False
-            UltimaGrabacionOk = False
             If GridHelper.SaveModifiedGridRows(Me, MainGridView, SQLd, CargarTablaSQL, Phases, BDaño, listacamposFg, ListaCamposGuardarPosic, ListaGrabar, Nothing, Nothing, False) Then
-                UltimaGrabacionOk = True
                 ' Reloading replaces the data source and empties ListaGrabar. Closing passes False
                 ' to skip it.
                 If recargar = True Then
