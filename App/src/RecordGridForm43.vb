@@ -24,7 +24,6 @@ Public NotInheritable Class RecordGridForm43
     Private orderByClause As String
     Private updateValues As New List(Of String)
     Private insertValues As New List(Of String)
-    Private saveSucceeded As Boolean = False
     ''' <summary>
     ''' Holds the keys of rows deleted in the grid that are not yet written. It is cleared on every
     ''' load, so a reload drops queued deletions that were never saved.
@@ -66,9 +65,12 @@ Public NotInheritable Class RecordGridForm43
                     Me.DataView.CloseEditor()
                     ' Saving happens only if the focused row passes validation. There is no reload
                     ' because the form is going away.
-                    Me.saveSucceeded = False
-                    If Me.DataView.UpdateCurrentRow Then Call SaveChanges(False)
-                    If Not Me.saveSucceeded Then e.Cancel = True
+                    If Me.DataView.UpdateCurrentRow Then
+                        Call SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.deletedKeys) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
@@ -201,9 +203,7 @@ Public NotInheritable Class RecordGridForm43
             ' This blocks a second save while one is running. Finally turns it back on even after
             ' an exception.
             Me.SaveItem.Enabled = False
-            Me.saveSucceeded = False
             If GridHelper.SaveModifiedGridRows(Me, Me.DataView, Me.tableName, Me.selectCommand, Me.keyFieldName, Me.columnLists, Me.columnNames, Me.updateValues, Me.deletedKeys, Nothing, Nothing, True) Then
-                Me.saveSucceeded = True
                 ' A reload happens only when the helper reports success, so failed edits stay
                 ' visible for correction.
                 If reload = True Then Call LoadData()
