@@ -79,11 +79,12 @@ Partial Public NotInheritable Class RecordGridForm44
                     ' runs row validation; a row that fails validation is not saved. The window
                     ' stays open unless the save succeeds.
                     MainView.CloseEditor()
-                    Dim savedBefore As Boolean = _boo_switch
-                    _boo_switch = False
-                    If Me.MainView.UpdateCurrentRow() Then Main1(False)
-                    If Not _boo_switch Then e.Cancel = True
-                    _boo_switch = _boo_switch Or savedBefore
+                    If Me.MainView.UpdateCurrentRow() Then
+                        Main1(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, ref_Code_list) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf msg = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
