@@ -226,7 +226,8 @@ Public NotInheritable Class RecordsForm9
             Dim gridView As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(Me.RecordGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
             If gridView Is Nothing Then Return
             GridHelper.ExportGridView(RecordGrid, gridView, CStr(CategoryEditItem.EditValue), False, True)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub brmAddGroupPanel_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
@@ -257,8 +258,8 @@ Public NotInheritable Class RecordsForm9
     End Sub
     ''' <summary>
     ''' Despite its name, this reloads the grid from sqlStringa and then puts back the user's find
-    ''' text, filter and focused row. The delete and clear handlers call it to refresh. It does not
-    ''' call SetGridColumns or Form_SplashScreeProtocollo.
+    ''' text, filter and focused row. The delete and clear handlers call it to refresh. It also
+    ''' calls Form_SplashScreeProtocollo and SetGridColumns after the saved layout.
     ''' </summary>
     Public Sub SaveLayout(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveLayoutItem.ItemClick
         Try
@@ -267,10 +268,12 @@ Public NotInheritable Class RecordsForm9
             Dim newFilterCriteria As DevExpress.Data.Filtering.CriteriaOperator = RecordView.ActiveFilterCriteria
             Dim newFilterString As String = RecordView.ActiveFilterString
             Dim fhr As Integer = RecordView.FocusedRowHandle
-            DataAccess2.BindGridFromCode(RecordGrid, sqlStringa)
+            RecordGrid.DataSource = _MetodoCaricaDati().DefaultView
             ' The saved layout is loaded before the captured state is restored, so the user's
             ' current search and filter win over the ones stored in the layout.
             GridHelper.LoadGridLayoutForForm(Me, RecordView)
+            Form_SplashScreeProtocollo()
+            SetGridColumns(RecordView)
             RecordView.FindFilterText = findTxt
             ' Clearing the find filter first makes the second call run the search again, even when
             ' the text is unchanged.
@@ -367,6 +370,7 @@ Public NotInheritable Class RecordsForm9
             Dim proceed As Boolean
             For Each rowHandle As Integer In selectedRows
                 dr = RecordView.GetDataRow(rowHandle)
+                If dr Is Nothing Then Continue For
                 proceed = True
                 ' ToString of DBNull is empty, so null and empty values both count as not filled.
                 If dr(CallerVerifier.GetString2(-1144458943)).ToString.Length > 0 Or dr(CallerVerifier.GetString2(-1144097806)).ToString.Length > 0 Or dr(CallerVerifier.GetString2(-1144097957)).ToString.Length > 0 Or dr(CallerVerifier.GetString2(-1144074335)).ToString.Length > 0 Then
@@ -375,11 +379,12 @@ Public NotInheritable Class RecordsForm9
                 End If
                 If proceed Then deleteScripts.Add(CStr(CallerVerifier.GetString2(-1142634253) & RecordView.GetRowCellValue(rowHandle, CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)))
             Next
-            If XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143201958)), selectedRows.Length), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+            If deleteScripts.Count > 0 AndAlso XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143201958)), deleteScripts.Count), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' The grid is reloaded only when the scripts report success.
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, deleteScripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then SaveLayout(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString)
         End Try
     End Sub
     Private Sub SearchMenuItem_Click(sender As Object, e As EventArgs) Handles SearchMenuItem.Click
