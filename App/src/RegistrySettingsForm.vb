@@ -11,12 +11,12 @@ Public NotInheritable Class RegistrySettingsForm
             ' On a 64-bit system the value lives under WOW6432Node in HKLM, and Save must open the
             ' same path.
             If Environment.Is64BitOperatingSystem Then
-                ' Opening the key writable needs write access to HKLM; without it the call throws
-                ' and the catch shows the message.
-                key = key.OpenSubKey("SOFTWARE\WOW6432Node\AlnoLinXP", True)
+                ' The key is opened read-only here, so viewing the value needs only read access
+                ' to HKLM.
+                key = key.OpenSubKey("SOFTWARE\WOW6432Node\AlnoLinXP", False)
                 strname = "RESTIME"
             Else
-                key = key.OpenSubKey("SOFTWARE\AlnoLinXP", True)
+                key = key.OpenSubKey("SOFTWARE\AlnoLinXP", False)
                 strname = "RESTIME"
             End If
             ' See if the key was successfully retrieved.
@@ -26,7 +26,11 @@ Public NotInheritable Class RegistrySettingsForm
                 SaveButton.Enabled = False
             Else
                 ' Use the method in the instance returned by OpenSubKey to retrieve a value for the specified name.
-                ValueEdit.EditValue = key.GetValue("RESTIME", 0)
+                Try
+                    ValueEdit.EditValue = key.GetValue("RESTIME", 0)
+                Finally
+                    key.Close()
+                End Try
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -52,8 +56,12 @@ Public NotInheritable Class RegistrySettingsForm
             Else
                 ' EditValue must convert to a 32-bit integer; other text throws and is shown in
                 ' the message box.
-                key.SetValue("RESTIME", ValueEdit.EditValue, RegistryValueKind.DWord)
-                GridHelper.ShowWarningNotice(String.Empty)
+                Try
+                    key.SetValue("RESTIME", ValueEdit.EditValue, RegistryValueKind.DWord)
+                    GridHelper.ShowWarningNotice(String.Empty)
+                Finally
+                    key.Close()
+                End Try
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, "Erreur".Translate, MessageBoxButtons.OK, MessageBoxIcon.Error)
