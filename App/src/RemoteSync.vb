@@ -1121,6 +1121,7 @@ Public NotInheritable Class RemoteSync
             SplashScreenManager.Default.SetWaitFormDescription(CallerVerifier.GetString2(-1143783926))
             SplashScreenManager.CloseForm(False)
             GridHelper.ShowStatusAlert(CallerVerifier.GetString2(-1143799322) & packageName, 5000)
+            Return True
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Msg_947 " & ex.Message.ToString, 10000)
@@ -1135,12 +1136,12 @@ Public NotInheritable Class RemoteSync
     ''' both host and login to be set.
     ''' </summary>
     Public Shared Function UploadWithFtp(packageId As Integer, packageName As String) As Boolean
+        Dim client As FtpClient = Nothing
         Try
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143124780), False) = 0 Then Return False
             If IsDisabled Then Return False
 
             Dim remotePath As String
-            Dim client As FtpClient
             Dim localPath As String
             Dim sql As String
             Dim table As DataTable
@@ -1210,11 +1211,13 @@ Public NotInheritable Class RemoteSync
             SplashScreenManager.Default.SetWaitFormDescription(CallerVerifier.GetString2(-1143783926))
             SplashScreenManager.CloseForm(False)
             GridHelper.ShowStatusAlert(CallerVerifier.GetString2(-1143799322) & packageName, 5000)
+            Return True
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Msg_947 " & ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
+            If client IsNot Nothing Then client.Dispose()
         End Try
 
     End Function
