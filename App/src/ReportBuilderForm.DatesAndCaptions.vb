@@ -81,6 +81,7 @@ Partial Public NotInheritable Class ReportBuilderForm
             StartDate.EditValue = d
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert("Internal error " & ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -135,6 +136,7 @@ Partial Public NotInheritable Class ReportBuilderForm
             EndDate.EditValue = d
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert("Internal error " & ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -175,6 +177,8 @@ Partial Public NotInheritable Class ReportBuilderForm
         ' Owning the dialog keeps it above this form while ShowDialog blocks.
         Me.AddOwnedForm(fSelection)
         fSelection.ShowDialog()
+        Me.RemoveOwnedForm(fSelection)
+        fSelection.Dispose()
     End Sub
 
     Private Sub RefreshTagCount(sender As Object, e As EventArgs) Handles GroupSelector.EditValueChanged
