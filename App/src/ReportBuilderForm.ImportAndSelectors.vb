@@ -268,9 +268,11 @@ Partial Public NotInheritable Class ReportBuilderForm
 
     Private Sub ShowSettingsDialog(ByVal sender As Object, ByVal e As EventArgs)
         ' As an owned form, the picker closes and minimizes together with this form.
-        Dim Frm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, FilePicker, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
-        AddOwnedForm(Frm)
-        Frm.ShowDialog()
+        Using Frm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, FilePicker, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+            AddOwnedForm(Frm)
+            Frm.ShowDialog()
+            RemoveOwnedForm(Frm)
+        End Using
 
     End Sub
 
