@@ -190,11 +190,11 @@ Partial Public NotInheritable Class ReportContext
                                     TimingLog = TimingLog + CallerVerifier.GetString2(-1143870485) + copyIndex.ToString() + CallerVerifier.GetString2(-1144118488) + Math.Round(Elapsed.TotalSeconds, 3).ToString() + CallerVerifier.GetString2(-1144108132)
                                     If waitSeconds > 0 Then
                                         GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143870510)), waitSeconds), 5000)
-                                        ' The pause blocks the current thread instead of awaiting.
+                                        ' The pause is awaited, so the current thread is not blocked.
                                         ' With default checked arithmetic, a setting above 2147483
                                         ' seconds overflows the multiplication, and the Catch then
                                         ' records the copy as failed.
-                                        Thread.Sleep(waitSeconds * 1000)
+                                        Await Task.Delay(waitSeconds * 1000)
                                     End If
                                     success = True
                                 Catch ex As Exception
@@ -245,6 +245,11 @@ Partial Public NotInheritable Class ReportContext
                                 ' missing path shows an alert and falls back to DefaultReportFile.
                                 ' Only the default file was checked for Nothing before the loop.
                                 layout = GridHelper.LoadReportLayout(reportFile, False)
+                                If layout Is Nothing Then
+                                    If showMessages Then GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143971835)) + reportFile, 10000)
+                                    success = False
+                                    Continue For
+                                End If
                                 layout.DataSource = ds
                                 Dim targetPrinter As String
                                 If printerName = String.Empty Then targetPrinter = AppHelper.ResolveAlias(CStr(ds.Tables(CallerVerifier.GetString2(-1143037913)).Rows(0)(CallerVerifier.GetString2(-1144471776) + copyIndex.ToString().Trim()))) Else targetPrinter = printerName
@@ -261,7 +266,7 @@ Partial Public NotInheritable Class ReportContext
                                         TimingLog = TimingLog + CallerVerifier.GetString2(-1143870485) + copyIndex.ToString() + CallerVerifier.GetString2(-1144118488) + Math.Round(Elapsed.TotalSeconds, 3).ToString() + CallerVerifier.GetString2(-1144108132)
                                         If waitSeconds > 0 Then
                                             GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143870510)), waitSeconds), 5000)
-                                            Thread.Sleep(waitSeconds * 1000)
+                                            Await Task.Delay(waitSeconds * 1000)
                                         End If
                                         success = True
                                     Catch ex As Exception
@@ -405,7 +410,7 @@ Partial Public NotInheritable Class ReportContext
                             TimingLog = TimingLog + CallerVerifier.GetString2(-1143870243) + Math.Round(Elapsed.TotalSeconds, 3).ToString() + CallerVerifier.GetString2(-1144108132)
                             If waitSeconds > 0 Then
                                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143870510)), waitSeconds), 5000)
-                                Thread.Sleep(waitSeconds * 1000)
+                                Await Task.Delay(waitSeconds * 1000)
                             End If
                         Catch ex As Exception
                             If showMessages Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143971412) + ex.Message.ToString(), 10000)
@@ -455,7 +460,7 @@ Partial Public NotInheritable Class ReportContext
                                 AppHelper.SaveDataSetAsXml(ds, AppHelper.CombinePathSegments(Application.StartupPath, CallerVerifier.GetString2(-1144747002) + copyIndex.ToString() + CallerVerifier.GetString2(-1144109581)), False)
                                 ds.WriteXmlSchema(AppHelper.CombinePathSegments(Application.StartupPath, CallerVerifier.GetString2(-1144747002) + copyIndex.ToString() + CallerVerifier.GetString2(-1143971677)))
                             End If
-                            ' A Print failure is swallowed here so that the PDF export for the
+                            ' A Print failure is caught here so that the PDF export for the
                             ' same copy still runs.
                             Try
                                 If targetPrinter.Length > 0 Then
@@ -466,10 +471,12 @@ Partial Public NotInheritable Class ReportContext
                                     TimingLog = TimingLog + CallerVerifier.GetString2(-1143870243) + Math.Round(Elapsed.TotalSeconds, 3).ToString() + CallerVerifier.GetString2(-1144108132)
                                     If waitSeconds > 0 Then
                                         GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143870510)), waitSeconds), 5000)
-                                        Thread.Sleep(waitSeconds * 1000)
+                                        Await Task.Delay(waitSeconds * 1000)
                                     End If
                                 End If
                             Catch ex As Exception
+                                If showMessages Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143971412) + ex.Message.ToString(), 10000)
+                                printed = False
                             End Try
                             ' The layout is loaded for every copy, even when no export follows. If
                             ' it comes back Nothing, the next line throws and the per-copy Catch
@@ -534,32 +541,38 @@ Partial Public NotInheritable Class ReportContext
                     ' adds only digits to the SQL text.
                     SqlText = CallerVerifier.GetString2(-1143903746) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958766), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143872666) + documentId.ToString() + CallerVerifier.GetString2(-1144100262)
                     Dim sqlReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, SqlText, True)
-                    If sqlReader.HasRows Then
-                        sqlReader.Read()
-                        SeriesId = CInt(sqlReader(CallerVerifier.GetString2(-1144118778)))
-                        PartyId = CInt(sqlReader(CallerVerifier.GetString2(-1144216835)))
-                        AlreadySent = CBool(sqlReader(CallerVerifier.GetString2(-1143958784)))
-                        qrCode = AppHelper.ToStringOrEmpty(sqlReader(CallerVerifier.GetString2(-1144049340)))
-                    Else
-                        If showMessages Then GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), 10000)
-                        Return False
-                    End If
-                    sqlReader.Close()
+                    Try
+                        If sqlReader.HasRows Then
+                            sqlReader.Read()
+                            SeriesId = CInt(sqlReader(CallerVerifier.GetString2(-1144118778)))
+                            PartyId = CInt(sqlReader(CallerVerifier.GetString2(-1144216835)))
+                            AlreadySent = CBool(sqlReader(CallerVerifier.GetString2(-1143958784)))
+                            qrCode = AppHelper.ToStringOrEmpty(sqlReader(CallerVerifier.GetString2(-1144049340)))
+                        Else
+                            If showMessages Then GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), 10000)
+                            Return False
+                        End If
+                    Finally
+                        sqlReader.Close()
+                    End Try
                     sqlReader = Nothing
                 Else
                     SqlText = CallerVerifier.GetString2(-1143903746) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958766), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143872730) + documentId.ToString() + CallerVerifier.GetString2(-1144100262)
                     Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SqlText, True)
-                    If oleReader.HasRows Then
-                        oleReader.Read()
-                        SeriesId = CInt(oleReader(CallerVerifier.GetString2(-1144118778)))
-                        PartyId = CInt(oleReader(CallerVerifier.GetString2(-1144216835)))
-                        AlreadySent = CBool(oleReader(CallerVerifier.GetString2(-1143958784)))
-                        qrCode = AppHelper.ToStringOrEmpty(oleReader(CallerVerifier.GetString2(-1144049340)))
-                    Else
-                        If showMessages Then GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), 10000)
-                        Return False
-                    End If
-                    oleReader.Close()
+                    Try
+                        If oleReader.HasRows Then
+                            oleReader.Read()
+                            SeriesId = CInt(oleReader(CallerVerifier.GetString2(-1144118778)))
+                            PartyId = CInt(oleReader(CallerVerifier.GetString2(-1144216835)))
+                            AlreadySent = CBool(oleReader(CallerVerifier.GetString2(-1143958784)))
+                            qrCode = AppHelper.ToStringOrEmpty(oleReader(CallerVerifier.GetString2(-1144049340)))
+                        Else
+                            If showMessages Then GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), 10000)
+                            Return False
+                        End If
+                    Finally
+                        oleReader.Close()
+                    End Try
                     oleReader = Nothing
                 End If
                 ' SeriesId was just read from the document. Zero or negative stops the run before
@@ -887,32 +900,38 @@ Partial Public NotInheritable Class ReportContext
                 If DataAccess.IsDirty Then
                     SqlText = CallerVerifier.GetString2(-1143903746) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143957828), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143903792) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958014), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143903836) + documentId.ToString() + CallerVerifier.GetString2(-1144100262)
                     Dim sqlReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, SqlText, True)
-                    If sqlReader.HasRows Then
-                        sqlReader.Read()
-                        SeriesId = CInt(sqlReader(CallerVerifier.GetString2(-1144118778)))
-                        PartyId = CInt(sqlReader(CallerVerifier.GetString2(-1144216835)))
-                        SecondPartyId = CInt(sqlReader(CallerVerifier.GetString2(-1144343143)))
-                        ThirdPartyId = CInt(sqlReader(CallerVerifier.GetString2(-1143957967)))
-                    Else
-                        If showMessages Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Return Nothing
-                    End If
-                    sqlReader.Close()
+                    Try
+                        If sqlReader.HasRows Then
+                            sqlReader.Read()
+                            SeriesId = CInt(sqlReader(CallerVerifier.GetString2(-1144118778)))
+                            PartyId = CInt(sqlReader(CallerVerifier.GetString2(-1144216835)))
+                            SecondPartyId = CInt(sqlReader(CallerVerifier.GetString2(-1144343143)))
+                            ThirdPartyId = CInt(sqlReader(CallerVerifier.GetString2(-1143957967)))
+                        Else
+                            If showMessages Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Return Nothing
+                        End If
+                    Finally
+                        sqlReader.Close()
+                    End Try
                     sqlReader = Nothing
                 Else
                     SqlText = CallerVerifier.GetString2(-1143903746) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143957828), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143903792) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958014), CallerVerifier.GetString2(-1144099316)) + CallerVerifier.GetString2(-1143903836) + documentId.ToString() + CallerVerifier.GetString2(-1144100262)
                     Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SqlText, True)
-                    If oleReader.HasRows Then
-                        oleReader.Read()
-                        SeriesId = CInt(oleReader(CallerVerifier.GetString2(-1144118778)))
-                        PartyId = CInt(oleReader(CallerVerifier.GetString2(-1144216835)))
-                        SecondPartyId = CInt(oleReader(CallerVerifier.GetString2(-1144343143)))
-                        ThirdPartyId = CInt(oleReader(CallerVerifier.GetString2(-1143957967)))
-                    Else
-                        If showMessages Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Return Nothing
-                    End If
-                    oleReader.Close()
+                    Try
+                        If oleReader.HasRows Then
+                            oleReader.Read()
+                            SeriesId = CInt(oleReader(CallerVerifier.GetString2(-1144118778)))
+                            PartyId = CInt(oleReader(CallerVerifier.GetString2(-1144216835)))
+                            SecondPartyId = CInt(oleReader(CallerVerifier.GetString2(-1144343143)))
+                            ThirdPartyId = CInt(oleReader(CallerVerifier.GetString2(-1143957967)))
+                        Else
+                            If showMessages Then XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Return Nothing
+                        End If
+                    Finally
+                        oleReader.Close()
+                    End Try
                     oleReader = Nothing
                 End If
                 If Not (SeriesId > 0) Then
