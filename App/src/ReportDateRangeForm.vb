@@ -119,7 +119,7 @@ Public NotInheritable Class ReportDateRangeForm
             End If
             Dim selezionati As String = String.Empty
             If DataAccess.RegistryStore.GetValue("", False) And DataAccess.RegistryStore.GetValue("", String.Empty).ToString.Length > 0 Then
-                selezionati = DataAccess.RegistryStore.GetValue("", String.Empty).ToString.Replace(";"c, ","c)
+                selezionati = DataAccess.RegistryStore.GetValue("", String.Empty).ToString.Replace(";", "','")
             End If
             ColumnSelector.Tag = "IN(-1" & IIf(selezionati.Length > 0, ",'" & selezionati & "'", String.Empty) & ")"
 
@@ -147,7 +147,7 @@ Public NotInheritable Class ReportDateRangeForm
     Private Function CloseItems() As Object
         Try
             'selezione altre condizioni 
-            Dim _SELECT_ As String = "OBI_DATAE <= '" & AppHelper.FormatQuotedDate(FromDateEdit.Text) & "' &&  OBI_DATAD = '" & AppHelper.FormatQuotedDate(ToDateEdit.Text) & "' !EMPTY( art_datao) AND OBI_FATT <= Chiuso)"
+            Dim _SELECT_ As String = "OBI_DATAE <= '" & AppHelper.FormatQuotedDate(FromDateEdit.Text) & "' AND OBI_DATAD = '" & AppHelper.FormatQuotedDate(ToDateEdit.Text) & "' AND NOT EMPTY( art_datao) AND OBI_FATT <= Chiuso"
             If LayoutButton.TabIndex = 0 Then
                 _SELECT_ = _SELECT_ & " "
             Else
@@ -293,6 +293,10 @@ Public NotInheritable Class ReportDateRangeForm
                 Exit Sub
             End If
             Dim dbDATA As DataTable = GetTable()      'data base con i dati
+            If dbDATA Is Nothing Then
+                XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             Dim listName As New List(Of String)()           'dichiarazione lista
             Dim listQuery As New List(Of String)()           'dichiarazione lista
             Dim listPara As New List(Of String)
@@ -305,7 +309,8 @@ Public NotInheritable Class ReportDateRangeForm
                 Me.AddOwnedForm(window)
                 window.Show()
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
