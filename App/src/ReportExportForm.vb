@@ -103,6 +103,7 @@ Public NotInheritable Class ReportExportForm
                 LoadCheckedItems()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -292,29 +293,32 @@ TranslationModule.Translate("Nichts ausgewählt"), MessageBoxButtons.YesNoCancel
 
                 DataAccess.ControlTypeName = String.Empty
 
-                While RS.Read()
-                    checkedCount = checkedCount + 1
+                Try
+                    While RS.Read()
+                        checkedCount = checkedCount + 1
 
-                    If RS("SALDO") > 0 Then
-                        debit = RS("SALDO")
-                        credit = 0
-                    ElseIf RS("SALDO") < 0 Then
-                        debit = 0
-                        credit = RS("SALDO") * -1
-                    Else
-                        debit = 0
-                        credit = 0
+                        If RS("SALDO") > 0 Then
+                            debit = RS("SALDO")
+                            credit = 0
+                        ElseIf RS("SALDO") < 0 Then
+                            debit = 0
+                            credit = RS("SALDO") * -1
+                        Else
+                            debit = 0
+                            credit = 0
 
-                    End If
+                        End If
 
-                    statements.Add("DELETE FROM IZ_STICHTAG WHERE ADRESSE1 = " + AddressLiteral(RS("ADRESSE1")) + "")
-                    statements.Add("UPDATE ADRESSEN SET GEPRUEFT_DATUM = " + AppHelper.FormatQuotedDate(DateBox.Text) + ", SOLL = " + AppHelper.NormalizeDecimalPoint(CStr(debit)) _
-                             + ", HABEN = " + AppHelper.NormalizeDecimalPoint(CStr(credit)) + " WHERE Stammdaten = 'Adressen' AND ADRESSE1 = '" + RS("ADRESSE1").ToString.Replace("'", "''") + "'")
-                    statements.Add("DELETE FROM IZ_EDP_HISTORY_ADRESSEN WHERE ADRNR = " + AddressLiteral(RS("ADRESSE1")) + "")
-                End While
+                        statements.Add("DELETE FROM IZ_STICHTAG WHERE ADRESSE1 = " + AddressLiteral(RS("ADRESSE1")) + "")
+                        statements.Add("UPDATE ADRESSEN SET GEPRUEFT_DATUM = " + AppHelper.FormatQuotedDate(DateBox.Text) + ", SOLL = " + AppHelper.NormalizeDecimalPoint(CStr(debit)) _
+                                 + ", HABEN = " + AppHelper.NormalizeDecimalPoint(CStr(credit)) + " WHERE Stammdaten = 'Adressen' AND ADRESSE1 = '" + RS("ADRESSE1").ToString.Replace("'", "''") + "'")
+                        statements.Add("DELETE FROM IZ_EDP_HISTORY_ADRESSEN WHERE ADRNR = " + AddressLiteral(RS("ADRESSE1")) + "")
+                    End While
 
 
-                RS.Close()
+                Finally
+                    RS.Close()
+                End Try
 
             Else
 
@@ -327,29 +331,32 @@ TranslationModule.Translate("Nichts ausgewählt"), MessageBoxButtons.YesNoCancel
 
                 DataAccess.ControlTypeName = String.Empty
 
-                While RSLg.Read()
-                    checkedCount = checkedCount + 1
+                Try
+                    While RSLg.Read()
+                        checkedCount = checkedCount + 1
 
-                    If RSLg("SALDO") > 0 Then
-                        debit = RSLg("SALDO")
-                        credit = 0
-                    ElseIf RSLg("SALDO") < 0 Then
-                        debit = 0
-                        credit = RSLg("SALDO") * -1
-                    Else
-                        debit = 0
-                        credit = 0
+                        If RSLg("SALDO") > 0 Then
+                            debit = RSLg("SALDO")
+                            credit = 0
+                        ElseIf RSLg("SALDO") < 0 Then
+                            debit = 0
+                            credit = RSLg("SALDO") * -1
+                        Else
+                            debit = 0
+                            credit = 0
 
-                    End If
+                        End If
 
-                    statements.Add("DELETE FROM IZ_STICHTAG WHERE ADRESSE1 = " + AddressLiteral(RSLg("ADRESSE1")) + "")
-                    statements.Add("UPDATE ADRESSEN SET GEPRUEFT_DATUM = " + AppHelper.FormatQuotedDate(DateBox.Text) + ", SOLL = " + AppHelper.NormalizeDecimalPoint(CStr(debit)) _
-                             + ", HABEN = " + AppHelper.NormalizeDecimalPoint(CStr(credit)) + " WHERE Stammdaten = 'Adressen' AND ADRESSE1 = '" + RSLg("ADRESSE1").ToString.Replace("'", "''") + "'")
-                    statements.Add("DELETE FROM IZ_EDP_HISTORY_ADRESSEN WHERE ADRNR = " + AddressLiteral(RSLg("ADRESSE1")) + "")
-                End While
+                        statements.Add("DELETE FROM IZ_STICHTAG WHERE ADRESSE1 = " + AddressLiteral(RSLg("ADRESSE1")) + "")
+                        statements.Add("UPDATE ADRESSEN SET GEPRUEFT_DATUM = " + AppHelper.FormatQuotedDate(DateBox.Text) + ", SOLL = " + AppHelper.NormalizeDecimalPoint(CStr(debit)) _
+                                 + ", HABEN = " + AppHelper.NormalizeDecimalPoint(CStr(credit)) + " WHERE Stammdaten = 'Adressen' AND ADRESSE1 = '" + RSLg("ADRESSE1").ToString.Replace("'", "''") + "'")
+                        statements.Add("DELETE FROM IZ_EDP_HISTORY_ADRESSEN WHERE ADRNR = " + AddressLiteral(RSLg("ADRESSE1")) + "")
+                    End While
 
 
-                RSLg.Close()
+                Finally
+                    RSLg.Close()
+                End Try
 
             End If
             GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Es wurden {0} Adressen geprüft."), checkedCount.ToString), 5000)
@@ -362,7 +369,7 @@ TranslationModule.Translate("Nichts ausgewählt"), MessageBoxButtons.YesNoCancel
             End If
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub CheckRecalc_EditValueChanged(sender As Object, e As EventArgs) Handles CheckRecalc.EditValueChanged
