@@ -5,8 +5,8 @@ Imports DevExpress.XtraSplashScreen
 Public Class ReportExportForm2
     ''' <summary>
     ''' Runs the permission, membership and module checks before filling in the output file name.
-    ''' Close does not leave this handler, so later checks and the name step still run after a
-    ''' failed check.
+    ''' Close does not leave this handler after a failed permission or membership check, so later
+    ''' checks still run; a failed module check closes the form and returns before the name step.
     ''' </summary>
     Private Sub ReportExportForm2_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
@@ -22,6 +22,7 @@ Public Class ReportExportForm2
             If DataAccess.RegistryStore.GetValue("ykz_root", String.Empty) <> String.Empty Then
                 XtraMessageBox.Show(TranslationModule.Translate("ASPモジュールの操作に対して許可されていません。") & DataAccess.RegistryStore.GetValue("ykz_root", String.Empty) & (" モジュールの操作に対して許可されていません。" & vbCrLf) & TranslationModule.Translate(" モジュール操作で実行できます。"), TranslationModule.Translate("エラー"))
                 Me.Close()
+                Return
             End If
 
             Me.OutputPathEdit.Text = UpdateManager.CreateNextFile()
@@ -136,7 +137,11 @@ Public Class ReportExportForm2
                         AppHost.FileSystemHelper.FileSystem.DeleteFile(OutputPathEdit.Text)
                         XtraMessageBox.Show(TranslationModule.Translate("データはダウンロードされました"), TranslationModule.Translate("エラー"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If
-                Catch
+                Catch ex As Exception
+                    If File.Exists(OutputPathEdit.Text) Then
+                        AppHost.FileSystemHelper.FileSystem.DeleteFile(OutputPathEdit.Text)
+                    End If
+                    Throw
 
                 Finally
                     SplashScreenManager.CloseForm(False)
