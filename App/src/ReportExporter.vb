@@ -8,7 +8,8 @@ Public NotInheritable Class ReportExporter
             Dim query As String = CallerVerifier.GetString2(-1141945267) & AppHelper.NormalizeDecimalPoint(CStr(amount)) & CallerVerifier.GetString2(-1141980575) & accountId.ToString
             Dim sql As String = query
             DataAccess2.ExecuteNonQueryWithProgress(sql, DataAccess2.ConnectionString, 0, 30)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -75,7 +76,10 @@ Public NotInheritable Class ReportExporter
                 Dim ids As New List(Of String)
                 ids = DataAccess2.ReadStringList(DataAccess.ControlTypeName)
                 ExportLines(ids, showMessages, progressBar, databaseName)
-            Catch
+            Catch ex As Exception
+                If showMessages Then
+                    XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                End If
             End Try
         Finally
             SplashScreenManager.CloseForm(False)
@@ -374,6 +378,7 @@ Public NotInheritable Class ReportExporter
                     GridHelper.ShowWarningNotice(String.Empty)
                 Else
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1141933256)), 10000)
+                    Return False
                 End If
             End If
             result = True
@@ -401,8 +406,12 @@ Public NotInheritable Class ReportExporter
                 list.Add(CallerVerifier.GetString2(-1141905591) & sourceId.ToString & CallerVerifier.GetString2(-1144100262))
                 list.Add(CallerVerifier.GetString2(-1141905082) & targetId.ToString & CallerVerifier.GetString2(-1141904630) & sourceId.ToString & CallerVerifier.GetString2(-1144100262))
                 list.Add(CallerVerifier.GetString2(-1141904158) & sourceId.ToString)
-                If DataAccess.ExecuteBatchInTransaction(Nothing, list, 2000, databaseName, progressBar, IsolationLevel.ReadUncommitted) AndAlso showMessage Then
-                    GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1141903098)), 5000)
+                If DataAccess.ExecuteBatchInTransaction(Nothing, list, 2000, databaseName, progressBar, IsolationLevel.ReadUncommitted) Then
+                    If showMessage Then
+                        GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1141903098)), 5000)
+                    End If
+                Else
+                    Return False
                 End If
             End If
             result = True
