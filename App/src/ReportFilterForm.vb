@@ -312,6 +312,7 @@ Public NotInheritable Class ReportFilterForm
                 viewer.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
