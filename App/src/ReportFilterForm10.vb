@@ -232,7 +232,7 @@ Public NotInheritable Class ReportFilterForm10
                 fg.Show()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -255,6 +255,7 @@ Public NotInheritable Class ReportFilterForm10
         hjk = New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Me.ItemsSelector, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         Me.AddOwnedForm(hjk)
         hjk.ShowDialog()
+        hjk.Dispose()
 
     End Sub
 
