@@ -178,7 +178,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                     For Each column As DataColumn In reportTable.Columns
                         If resultRow(CallerVerifier.GetString2(-1144409115)) Is DBNull.Value Then
                         Else
-                            If column.ColumnName.StartsWith(CallerVerifier.GetString2(-1143001122) & resultRow(CallerVerifier.GetString2(-1144409115))) Then
+                            If column.ColumnName.StartsWith(CallerVerifier.GetString2(-1143001122) & resultRow(CallerVerifier.GetString2(-1144409115)) & CallerVerifier.GetString2(-1143001173)) Then
                                 Dim columnName As String = column.ColumnName
                                 Dim suffix As String = columnName.Substring(columnName.Length - 1, 1)
                                 Dim valueColumn As String = QuarterLabel(CInt(suffix))
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                 DurumGostergesi.EditValue = _rowIndex
                 DurumGostergesi.Refresh()
                 foundRow = reportTable.Rows.Find(hallResultRow(CallerVerifier.GetString2(-1144608893)))
-                If foundRow IsNot Nothing Then
+                If foundRow IsNot Nothing AndAlso reportTable.Columns.Contains(CallerVerifier.GetString2(-1143002104)) Then
                     foundRow.BeginEdit()
                     foundRow.Item(CallerVerifier.GetString2(-1143002104)) = hallResultRow(CallerVerifier.GetString2(-1144845480))
                     foundRow.Item(CallerVerifier.GetString2(-1144924264)) = ApplyMathFunction(foundRow.Item(CallerVerifier.GetString2(-1142998984))) - ApplyMathFunction(hallResultRow(CallerVerifier.GetString2(-1144845480)))
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                         foundRow.Item(CallerVerifier.GetString2(-1143002075)) = ApplyMathFunction(foundRow.Item(CallerVerifier.GetString2(-1143002104))) / ApplyMathFunction(foundRow.Item(CallerVerifier.GetString2(-1142998984)))
                     End If
                     foundRow.EndEdit()
-                Else
+                ElseIf foundRow Is Nothing Then
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142999993) & hallResultRow(CallerVerifier.GetString2(-1144608893)) & CallerVerifier.GetString2(-1143000020), 10000)
                 End If
             Next
@@ -247,9 +247,11 @@ Partial Public NotInheritable Class ReportFilterForm11
                     Next
                     newRow.Item(_rowIndex) = _columnTotal
                 Next
-                newRow.Item(CallerVerifier.GetString2(-1144924264)) = ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1142998984))) - ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1143002104)))
-                If ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1142998984))) > 0 Then
-                    newRow.Item(CallerVerifier.GetString2(-1143002075)) = ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1143002104))) / ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1142998984)))
+                If reportTable.Columns.Contains(CallerVerifier.GetString2(-1143002104)) Then
+                    newRow.Item(CallerVerifier.GetString2(-1144924264)) = ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1142998984))) - ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1143002104)))
+                    If ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1142998984))) > 0 Then
+                        newRow.Item(CallerVerifier.GetString2(-1143002075)) = ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1143002104))) / ApplyMathFunction(newRow.Item(CallerVerifier.GetString2(-1142998984)))
+                    End If
                 End If
                 reportTable.Rows.Add(newRow)
             End If
