@@ -51,7 +51,7 @@ Partial Public Class ReportFilterForm11
             DataAccess.AddStringColumn(Da_Lap2, "a1", True, 0, String.Empty, String.Empty, -1)
             For Each row As DataRow In Me._fieldTable.Rows
                 If row("Level") < 4 Then
-                    _columnName = CStr("Lap" & row("Level"))
+                    _columnName = CStr("a" & (row("Level") + 1))
                     _columnCaption = CStr("a" & row("TenKPI"))
                     DataAccess.AddDecimalColumn(Da_Lap2, _columnName, False, _columnCaption, 0D, -1)
                     If row("Level") = 3 Then
@@ -98,7 +98,7 @@ Partial Public Class ReportFilterForm11
             m3("a3") = m23("a3") + m24("a3")
             m3("a4") = m24("a4") + m23("a4")
             m3("NhiemVuThuoc") = m23("NhiemVuThuoc") + m24("NhiemVuThuoc")
-            m3("KhongThuocNhiemVu") = m24("KhongThuocNhiemVu") - m23("KhongThuocNhiemVu")
+            m3("KhongThuocNhiemVu") = m23("KhongThuocNhiemVu") + m24("KhongThuocNhiemVu")
             If m3("a4") <> 0 Then
                 m3("SumIsTrue") = m3("NhiemVuThuoc") / Math.Sqrt(m3("a4"))
             End If
@@ -312,20 +312,20 @@ Partial Public Class ReportFilterForm11
             _filterExpression = String.Empty
             _currentFolderKey = String.Empty
             If _departmentFilter <> String.Empty Then
-                _filterExpression &= " AND TDKG.TransferId in (" & _departmentFilter & ") "
-                _currentFolderKey &= " AND TDKG.TransferId in (" & _departmentFilter & ") "
+                _filterExpression &= " AND TDKG.TransferId in (" & LueTransfer.EditValue.ToString() & ") "
+                _currentFolderKey &= " AND TDKG.TransferId in (" & LueTransfer.EditValue.ToString() & ") "
             End If
             If _categoryFilter2 <> String.Empty Then
-                _filterExpression &= " AND TDKG.KPIId in (" & _categoryFilter2 & ") "
+                _filterExpression &= " AND TDKG.KPIId in (" & LueKPIId.EditValue.ToString() & ") "
             End If
             If _tagValue <> String.Empty Then
                 _filterExpression &= " AND TDKG.KPIType in (" & _tagValue & ") "
             End If
             If _extraFilter <> String.Empty Then
-                _filterExpression &= " AND TDKG.NhomId in (" & _extraFilter & ") "
+                _filterExpression &= " AND TDKG.NhomId in (" & LueNhom.EditValue.ToString() & ") "
             End If
             If _categoryFilter <> String.Empty Then
-                _filterExpression &= " AND NM.NhaMayId in (" & _categoryFilter & ") "
+                _filterExpression &= " AND NM.NhaMayId in (" & LueNha_May.EditValue.ToString() & ") "
             End If
             _reportContext = New ReportFilter
             _reportContext.SetFilterExpression(_filterExpression)
