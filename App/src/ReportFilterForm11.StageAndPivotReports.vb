@@ -30,7 +30,7 @@ Partial Public NotInheritable Class ReportFilterForm11
              "CAST(ModelDetail.ModelId AS NVARCHAR(MAX)) + '|' + CAST(ModelDetail.Selida AS NVARCHAR(MAX)) + '|' + CAST(ModelDetail.Seira AS NVARCHAR(MAX)) AS FlDetailAttrId, " + _
              "COALESCE(ModelDetail.Grammi,0) AS Grammi, COALESCE(ModelDetail.Stili,22) AS Stili, COALESCE(ModelDetail.GrammesPano,0) AS GrammesPano, COALESCE(ModelDetail.StiliPano,0) AS StiliPano, COALESCE(ModelDetail.GrammesKato,1000) AS GrammesKato, COALESCE(ModelDetail.StiliKato,22) AS StiliKato, COALESCE(ModelDetail.AutosinxPlatos,1) AS AutosinxPlatos, COALESCE(ModelDetail.AutoFit,1) AS AutoFit " + _
              "FROM ModelDetail WHERE ModelDetail.ModelId = '{0}' AND ModelDetail.EidosId = '{1}' AND ModelDetail.IdEtaireias = '{2}' AND ModelDetail.IdYpokatastimatos = '{3}' ORDER BY ModelDetail.Selida, ModelDetail.Seira", _
-             AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetModelId(), AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId())
+             _reportContext.GetModelId(), AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId())
 
             detailTable = DataAccess2.FillDataTable(_sqlQuery, "ReportData")
             If detailTable Is Nothing OrElse detailTable.Rows.Count = 0 Then
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             Dim ysTotPcs As Decimal = GridHelper.SumDataTableColumn(detailTable, "GrammesPano")
             For Each row As DataRow In detailTable.Rows
                 row.BeginEdit()
-                row("FxubCalc") = Math.Round((row("GrammesPano") / ysTotPcs), 4, MidpointRounding.AwayFromZero)
+                row("FxubCalc") = If(ysTotPcs = 0, 0D, Math.Round((row("GrammesPano") / ysTotPcs), 4, MidpointRounding.AwayFromZero))
                 row("FxusCalc") = Math.Round((row("GrammesPano") - row("GrammesKato")), 2, MidpointRounding.AwayFromZero)
                 row.EndEdit()
             Next
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             End If
 
             '' Primary key
-            headTable.PrimaryKey = New DataColumn() {headTable.Columns("StiliId")}
+            headTable.PrimaryKey = New DataColumn() {headTable.Columns("FlModelId")}
 
             '' Accept
             headTable.AcceptChanges()
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class ReportFilterForm11
              "COALESCE(ModelDetail.Grammi,0) AS Grammi, COALESCE(ModelDetail.Stili,22) AS Stili, COALESCE(ModelDetail.GrammesPano,0) AS GrammesPano, COALESCE(ModelDetail.StiliPano,0) AS StiliPano, COALESCE(ModelDetail.GrammesKato,1000) AS GrammesKato, COALESCE(ModelDetail.StiliKato,22) AS StiliKato, COALESCE(ModelDetail.AutosinxPlatos,1) AS AutosinxPlatos, COALESCE(ModelDetail.AutoFit,1) AS AutoFit, " +
              "ModelDetail.Stili AS FxubKat, ModelDetail.Stili AS FxusKat " +
              "FROM ModelDetail WHERE ModelDetail.ModelId = '{0}' AND ModelDetail.EidosId = '{1}' AND ModelDetail.IdEtaireias = '{2}' AND ModelDetail.IdYpokatastimatos = '{3}' ORDER BY ModelDetail.Selida, ModelDetail.Seira", _
-             _fiscalPeriod.DeiktisExodonKentrakostousIds, _fiscalPeriod.StadioIdExoda, AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _fiscalPeriod.StadioIdEsoda, AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId(), _fiscalPeriod.StadioIdExoda, AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId())
+             _reportContext.GetModelId(), AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId())
 
             detailTable = DataAccess2.FillDataTable(_sqlQuery, "ReportData")
             If detailTable Is Nothing OrElse detailTable.Rows.Count = 0 Then
@@ -391,13 +391,13 @@ Partial Public NotInheritable Class ReportFilterForm11
             Dim pivotColumns As String = String.Join("," + Environment.NewLine, From code In stageCodes Select String.Format("ISNULL({0},0) AS '{1}'", code, code))
 
             _sqlQuery = String.Format("SELECT {0}, Sections.SectionsId, Sections.OnomasiaSxeseis " +
-                                  "FROM (SELECT PvM.MS AS ModelSel, PvM.Sq AS StiliSq, PvM.Gr AS GrammesSq, PvM.ModelId AS SelModelId From (SELECT ModelSeiraSelidas.ModelSel, PagiaStilesMetro.StiliId AS Sq, ModelSeiraSelidas.Grammi AS Gr, ModelSeiraSelidas.ModelId FROM ModelSeiraSelidas INNER JOIN PagiaStilesMetro ON ModelSeiraSelidas.StiliIdKentroKostous = PagiaStilesMetro.StiliIdML WHERE ModelSeiraSelidas.ModelId = '{5}' AND PagiaStilesMetro.StiliIdML = '{1}' AND ModelSeiraSelidas.EidosId = '{2}' AND ModelSeiraSelidas.IdEtaireias = '{3}' AND ModelSeiraSelidas.IdYpokatastimatos = '{4}') AS PvM PIVOT (SUM(PvM.Gr) FOR PvM.Sq IN ( {0} )) AS pm) AS SC,  " +
+                                  "FROM (SELECT PvM.MS AS ModelSel, PvM.Sq AS StiliSq, PvM.Gr AS GrammesSq, PvM.ModelId AS SelModelId From (SELECT ModelSeiraSelidas.ModelSel, PagiaStilesMetro.StiliId AS Sq, ModelSeiraSelidas.Grammi AS Gr, ModelSeiraSelidas.ModelId FROM ModelSeiraSelidas INNER JOIN PagiaStilesMetro ON ModelSeiraSelidas.StiliIdKentroKostous = PagiaStilesMetro.StiliIdML WHERE ModelSeiraSelidas.ModelId = '{5}' AND PagiaStilesMetro.StiliIdML = '{1}' AND ModelSeiraSelidas.EidosId = '{2}' AND ModelSeiraSelidas.IdEtaireias = '{3}' AND ModelSeiraSelidas.IdYpokatastimatos = '{4}') AS PvM PIVOT (SUM(PvM.Gr) FOR PvM.Sq IN ( {6} )) AS pm) AS SC,  " +
                                   "(SELECT ModelHead.ModelId, ModelHead.EidosId, ModelHead.IdEtaireias, ModelHead.IdYpokatastimatos, ModelHead.SectionsId FROM ModelHead WHERE ModelHead.ModelId = '{5}' AND ModelHead.EidosId = '{2}' AND ModelHead.IdEtaireias = '{3}' AND ModelHead.IdYpokatastimatos = '{4}') AS MD,  " +
                                   "Sections Where Sections.EidosId = '{2}' AND Sections.IdEtaireias = '{3}' AND  Sections.IdYpokatastimatos = '{4}' AND Sections.SectionsId = MD.SectionsId AND MD.ModelId = SC.SelModelId Order by Sections.SectionsId",
                                   pivotColumns,
                                   IIf(useExpenseStage = True, _fiscalPeriod.StadioIdExoda, _fiscalPeriod.StadioIdEsoda),
                                   AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId(),
-                                  summaryColumns)
+                                  _reportContext.GetModelId(), String.Join(",", stageCodes))
 
             '' Load Data
             stageTable = DataAccess2.FillDataTable(_sqlQuery, "ReportData")
@@ -493,7 +493,7 @@ Partial Public NotInheritable Class ReportFilterForm11
             Dim stageTable As New DataTable
 
             _sqlQuery = String.Format("SELECT PagiaStilesMetro.StiliId, PagiaStilesMetro.Perigrafi" + _
-             " FROM PagiaStilesMetro WHERE  PagiaStilesMetro.EidosId = '{1}' AND PagiaStilesMetro.IdEtaireias = '{2}' AND PagiaStilesMetro.IdYpokatastimatos = '{3}'", _
+             " FROM PagiaStilesMetro WHERE PagiaStilesMetro.StiliIdML = '{0}' AND PagiaStilesMetro.EidosId = '{1}' AND PagiaStilesMetro.IdEtaireias = '{2}' AND PagiaStilesMetro.IdYpokatastimatos = '{3}'", _
              _fiscalPeriod.StadioIdExoda, AppHelper.FormatQuotedDate(kindEdit.Text), AppHelper.FormatQuotedDate(companyEdit.Text), _reportContext.GetBranchId())
 
             stageTable = DataAccess2.FillDataTable(_sqlQuery, "ReportData")
