@@ -21,7 +21,7 @@ Partial Public NotInheritable Class ReportFilterForm11
                 Return CallerVerifier.GetString2(-1142958677)
             End If
         Catch
-            Return String.Empty
+            Throw
         End Try
     End Function
 
