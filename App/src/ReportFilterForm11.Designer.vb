@@ -1050,7 +1050,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.dateEditFirst.Properties.EditFormat.FormatString = "dd.MM.yyyy HH:mm"
         Me.dateEditFirst.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dateEditFirst.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.dateEditFirst.Properties.MaskSettings.Set("MaskManagerType", "dd.MM.yyyy HH:mm")
+        Me.dateEditFirst.Properties.MaskSettings.Set("mask", "dd.MM.yyyy HH:mm")
         Me.dateEditFirst.Properties.ShowWeekNumbers = True
         Me.dateEditFirst.Size = New System.Drawing.Size(99, 22)
         Me.dateEditFirst.TabIndex = 96
@@ -1070,7 +1070,7 @@ Partial Public NotInheritable Class ReportFilterForm11
         Me.dateEditLast.Properties.EditFormat.FormatString = "dd.MM.yyyy HH:mm"
         Me.dateEditLast.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.dateEditLast.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.dateEditLast.Properties.MaskSettings.Set("MaskManagerType", "dd.MM.yyyy HH:mm")
+        Me.dateEditLast.Properties.MaskSettings.Set("mask", "dd.MM.yyyy HH:mm")
         Me.dateEditLast.Properties.ShowWeekNumbers = True
         Me.dateEditLast.Size = New System.Drawing.Size(99, 22)
         Me.dateEditLast.TabIndex = 95
