@@ -260,7 +260,9 @@ Public NotInheritable Class ReportFilterForm12
                 f.Show()
             End If
 
-        Catch
+        Catch ex As Exception
+            'Mostra errore
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -275,7 +277,7 @@ Public NotInheritable Class ReportFilterForm12
 
         Me.FromDateEdit.EditValue = DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144788535))
         Me.ToDateEdit.EditValue = DataAccess2.ExecuteScalarObject(CallerVerifier.GetString2(-1144788551))
-        Me.TypeComboBox.EditValue = CallerVerifier.GetString2(-1144246832)
+        Me.TypeComboBox.EditValue = TranslationModule.Translate(CallerVerifier.GetString2(-1144246832))
         ' This query is run once just below, so its count can be shown in the button caption.
         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144841593)
         ' This uses the same format string as the selected-items label: a translated caption plus
