@@ -300,7 +300,8 @@ Public NotInheritable Class ReportFilterForm14
                     mdr.Show()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("~"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -324,7 +325,7 @@ Public NotInheritable Class ReportFilterForm14
             If DataAccess.RegistryStore.GetValue("LoadDocStcs", False) And (DataAccess.RegistryStore.GetValue("DocumentsStc", String.Empty).ToString.Length > 0) Then
                 ListOfItems = DataAccess.RegistryStore.GetValue("DocumentsStc", String.Empty).ToString.Replace(";"c, ","c)
             End If
-            RegionCheckedCombo.Tag = "SELECT DOC_NO " & IIf((ListOfItems.Length > 0), "FROM DOC WHERE DOC_NO IN (" & ListOfItems & ") ", String.Empty) & "ORDER BY DOC_NAME"
+            RegionCheckedCombo.Tag = "SELECT DOC_NO, DOC_NAME FROM DOC " & IIf((ListOfItems.Length > 0), "WHERE DOC_NO IN (" & ListOfItems & ") ", String.Empty) & "ORDER BY DOC_NAME"
 
             GridHelper.BindCheckedComboBoxToQuery(RegionCheckedCombo, CStr(RegionCheckedCombo.Tag), "DOC_NO", "DOC_NAME")
 
@@ -351,7 +352,8 @@ Public NotInheritable Class ReportFilterForm14
             ' Resets to the no-branch state that the preview and grid handlers test for.
             PreviewButton.TabIndex = 0
 
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("~"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
