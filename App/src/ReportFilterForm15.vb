@@ -241,6 +241,7 @@ Public NotInheritable Class ReportFilterForm15
                 f_dmy.Show()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString)
         Finally
             Me.Cursor = System.Windows.Forms.Cursors.Arrow
         End Try
@@ -272,6 +273,7 @@ Public NotInheritable Class ReportFilterForm15
         Dim f_df As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Me.ColumnsButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
         Me.AddOwnedForm(f_df)
         f_df.ShowDialog()
+        f_df.Dispose()
     End Sub
 
     Private Sub SearchButton_Click(sender As Object, e As EventArgs) Handles SearchButton.Click
