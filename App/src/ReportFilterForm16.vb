@@ -70,7 +70,8 @@ Public NotInheritable Class ReportFilterForm16
             AppHelper.SaveDataSetAsXml(_ds, _curtitulo, False)
 
             GridHelper.ShowWarningNotice(TranslationModule.Translate(Formularios.avisocompleto))
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -93,7 +94,8 @@ Public NotInheritable Class ReportFilterForm16
                 AddOwnedForm(c)
                 c.Show()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
