@@ -11,6 +11,7 @@ Public NotInheritable Class ReportFilterForm17
     Private selectedProductCount As Integer
     Private filterValues As New List(Of String)
     Private connectionsMode As Boolean
+    Private attributeFilterError As Boolean
 
     Sub New(Optional products As String = "", Optional fromDateEdit As DateEdit = Nothing,
         Optional toDateEdit As DateEdit = Nothing, Optional showConnections As Boolean = False)
@@ -142,7 +143,9 @@ Public NotInheritable Class ReportFilterForm17
             End If
 
             Dim table As DataTable = New DataTable
-            table = DataAccess2.FillDataTable(BuildExportQuery(), CallerVerifier.GetString2(-1144192324))
+            Dim query As String = BuildExportQuery()
+            If attributeFilterError Then Return
+            table = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144192324))
             Dim reportData As New DataSet
             reportData.Tables.Add(table.Copy)
             reportData.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), CallerVerifier.GetString2(-1144106252)).Copy)
@@ -225,6 +228,7 @@ Public NotInheritable Class ReportFilterForm17
     End Function
 
     Private Function BuildAttributeFilter() As String
+        attributeFilterError = False
         Try
             Dim manufacturer As String = String.Empty
             Dim vendor As String = String.Empty
@@ -232,15 +236,17 @@ Public NotInheritable Class ReportFilterForm17
             manufacturer = CStr(ManufacturerLikeCombo.EditValue)
             vendor = CStr(VendorLikeCombo.EditValue)
             brand = CStr(BrandLikeCombo.EditValue)
-            manufacturer = manufacturer.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)))
-            vendor = vendor.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)))
-            brand = brand.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471)))
+            manufacturer = AppHelper.EscapeQuotes(manufacturer.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471))))
+            vendor = AppHelper.EscapeQuotes(vendor.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471))))
+            brand = AppHelper.EscapeQuotes(brand.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471))))
             If (vendor.Length > 0 Or brand.Length > 0) And manufacturer.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                attributeFilterError = True
                 Return String.Empty
             End If
             If brand.Length > 0 And vendor.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                attributeFilterError = True
                 Return String.Empty
             End If
             Dim filter As String
@@ -363,6 +369,7 @@ Public NotInheritable Class ReportFilterForm17
                      True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         Me.AddOwnedForm(picker)
         picker.ShowDialog()
+        picker.Dispose()
     End Sub
 
     Private Sub BrowseFileButton_Click(sender As Object, e As EventArgs) Handles BrowseFileButton.Click
@@ -376,7 +383,8 @@ Public NotInheritable Class ReportFilterForm17
                 Me.AddOwnedForm(linkForm)
                 linkForm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
