@@ -90,7 +90,7 @@ Public Class ReportFilterForm18
         ElseIf dim1 = TranslationModule.Translate("Februar") Then
             Return "2"
         ElseIf dim1 = TranslationModule.Translate("März") Then
-            Return "3" & MainMenuHelper.EditionName
+            Return "3"
         ElseIf dim1 = TranslationModule.Translate("April") Then
             Return "4"
         ElseIf dim1 = TranslationModule.Translate("Mai") Then
@@ -202,6 +202,7 @@ Public Class ReportFilterForm18
                         sql = CStr("" & dtr1("pnr") & "" & SelectionCombo.EditValue & "" & AppHelper.FormatQuotedDate(DateFrom.Text) & "" & AppHelper.FormatQuotedDate(DateTo.Text) & "")
 
                         daReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql, True)
+                        Try
 
                         If daReader.HasRows Then
                             daReader.Read()
@@ -238,6 +239,9 @@ Public Class ReportFilterForm18
 
                             daReader.Close()
                         End If
+                        Finally
+                            daReader.Close()
+                        End Try
                     Next
                 Else
                     For Each dtr2 As Object In dt.Rows
@@ -246,6 +250,7 @@ Public Class ReportFilterForm18
                         sql = CStr("" & dtr2("pnr") & "" & SelectionCombo.EditValue & "" & AppHelper.FormatQuotedDate(DateFrom.Text) & "" & AppHelper.FormatQuotedDate(DateTo.Text) & "")
 
                         oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sql, True)
+                        Try
 
                         If oleReader.HasRows Then
                             oleReader.Read()
@@ -282,6 +287,9 @@ Public Class ReportFilterForm18
 
                             oleReader.Close()
                         End If
+                        Finally
+                            oleReader.Close()
+                        End Try
                     Next
                 End If
             End If
@@ -349,7 +357,8 @@ Public Class ReportFilterForm18
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
