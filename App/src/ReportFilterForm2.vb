@@ -40,7 +40,7 @@ Public NotInheritable Class ReportFilterForm2
             If SicePresent_Maximum = CDate("20780101") Then EndDateEdit.BackColor = Color.AliceBlue Else EndDateEdit.BackColor = Color.Azure
             EndDateEdit.EditValue = SicePresent_Maximum
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -59,7 +59,7 @@ Public NotInheritable Class ReportFilterForm2
             If SicePresent_Minimum = CDate("20200101") Then StartDateEdit.BackColor = Color.AliceBlue Else StartDateEdit.BackColor = Color.Azure
             StartDateEdit.EditValue = SicePresent_Minimum
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -245,12 +245,10 @@ Public NotInheritable Class ReportFilterForm2
             SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
             ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
             If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
             If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
             Dim Filter As String
             If FirstValue.Length > 0 Then
@@ -262,7 +260,7 @@ Public NotInheritable Class ReportFilterForm2
             If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             Return Filter
         Catch ex As Exception
-            Return String.Empty
+            Throw
         End Try
     End Function
 
@@ -278,12 +276,10 @@ Public NotInheritable Class ReportFilterForm2
             SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
             ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
             If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
             If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
             Dim Filter As String
             If FirstValue.Length > 0 Then
@@ -295,7 +291,7 @@ Public NotInheritable Class ReportFilterForm2
             If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             Return Filter
         Catch ex As Exception
-            Return String.Empty
+            Throw
         End Try
     End Function
 
@@ -389,6 +385,7 @@ Public NotInheritable Class ReportFilterForm2
         Dim frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, PageSelector, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         Me.AddOwnedForm(frm)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub StatusClearButton_Click(sender As Object, e As EventArgs) Handles StatusClearButton.Click
@@ -403,7 +400,7 @@ Public NotInheritable Class ReportFilterForm2
                 Grafico.Show()
             End If
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
