@@ -220,6 +220,7 @@ Public NotInheritable Class ReportFilterForm20
                 rp.ShowPreview()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144952994) & ex.Message.ToString, 10000)
         Finally
@@ -314,12 +315,12 @@ Public NotInheritable Class ReportFilterForm20
 
             If (operatoreEssicco.Length > 0 Or umiditaEssica.Length > 0) And cmbEssico.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If umiditaEssica.Length > 0 And operatoreEssicco.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If cmbEssico.Length > 0 Then
@@ -336,6 +337,8 @@ Public NotInheritable Class ReportFilterForm20
                 retsql += CallerVerifier.GetString2(-1144066343) & umiditaEssica & IIf(TypeCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             End If
 
+        Catch ex As OperationCanceledException
+            Throw
         Catch
             Return String.Empty
         End Try
@@ -415,9 +418,11 @@ Public NotInheritable Class ReportFilterForm20
 
     Private Sub SelectionButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectionButton.Click
 
-        Dim frm As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Me.SelectionButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
-        Me.AddOwnedForm(frm)
-        frm.ShowDialog()
+        Using frm As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Me.SelectionButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
+            Me.AddOwnedForm(frm)
+            frm.ShowDialog()
+            Me.RemoveOwnedForm(frm)
+        End Using
     End Sub
 
     Private Sub ClearSearchButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearSearchButton.Click
