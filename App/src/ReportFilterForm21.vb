@@ -78,7 +78,7 @@ Public NotInheritable Class ReportFilterForm21
         Try
             ' 31/12/2999 is the ceiling for the minimum of three scalar dates. It stays, with
             ' AliceBlue, when every result is DBNull or later.
-            Dim oDate As Object = CDate("31/12/2999")
+            Dim oDate As Object = New Date(2999, 12, 31)
             DataAccess.ControlTypeName = ""
             Dim xDate_ As Object = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
 
@@ -100,7 +100,7 @@ Public NotInheritable Class ReportFilterForm21
                 If xDate_ < oDate Then oDate = xDate_
             End If
 
-            If oDate = CDate("31/12/2999") Then StartDate.BackColor = Color.AliceBlue Else StartDate.BackColor = Color.Azure
+            If oDate = New Date(2999, 12, 31) Then StartDate.BackColor = Color.AliceBlue Else StartDate.BackColor = Color.Azure
             StartDate.EditValue = oDate
         Catch ex As Exception
         End Try
@@ -151,11 +151,11 @@ Public NotInheritable Class ReportFilterForm21
             PickerButton.TabIndex = 0
 
             Dim selectedSocietaStr = String.Empty
-            ' The saved setting is ';'-separated and is turned into ',' for the IN list. An empty
+            ' The saved setting is ';'-separated and each id is quoted separately for the IN list. An empty
             ' or missing setting adds no WHERE clause, so every customer is loaded.
-            If DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", False) And
+            If DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", False) IsNot Nothing AndAlso
                DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", String.Empty).ToString.Length > 0 Then
-                selectedSocietaStr = DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", String.Empty).ToString.Replace(";"c, ","c)
+                selectedSocietaStr = DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", String.Empty).ToString.Replace(";", "','")
             End If
             ' The query is kept in Tag; the combo shows Ragione_Sociale and stores PK_id. CheckAll
             ' makes every loaded row start selected.
@@ -165,9 +165,9 @@ Public NotInheritable Class ReportFilterForm21
             PrimaryMultiSelect.CheckAll()
 
             Dim selectedFattureType = String.Empty
-            If DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", False) And
+            If DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", False) IsNot Nothing AndAlso
                 DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", String.Empty).ToString.Length > 0 Then
-                selectedFattureType = DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", String.Empty).ToString.Replace(";"c, ","c)
+                selectedFattureType = DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", String.Empty).ToString.Replace(";", "','")
             End If
             ' Same table and shape as the first list, filtered by the cU_FattureStampaTipo setting
             ' instead.
@@ -258,7 +258,8 @@ Public NotInheritable Class ReportFilterForm21
                 TranslationModule.TranslateReport(ReportFatture)
                 ReportFatture.ShowPreview()
             End If
-        Catch
+        Catch exc As Exception
+            XtraMessageBox.Show(exc.Message.ToString, TranslationModule.Translate("msg_attenzione"), System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -462,9 +463,11 @@ Public NotInheritable Class ReportFilterForm21
 
     Private Sub PickerButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PickerButton.Click
         Dim oForm As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, PickerButton, TranslationModule.Translate("Staca questa opzione per selezionare un range temporale"))
-        ' Owning the selector ties it to this form's lifetime and z-order while it runs modally.
+        ' Owning the selector ties it to this form's z-order while it runs modally; it is released once closed.
         MyBase.AddOwnedForm(oForm)
         oForm.ShowDialog()
+        MyBase.RemoveOwnedForm(oForm)
+        oForm.Dispose()
     End Sub
 
     Private Sub CommentMenuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommentMenuButton.Click
@@ -479,7 +482,8 @@ Public NotInheritable Class ReportFilterForm21
                 MyBase.AddOwnedForm(ReportForm)
                 ReportForm.Show()
             End If
-        Catch
+        Catch exc As Exception
+            XtraMessageBox.Show(exc.Message.ToString, TranslationModule.Translate("msg_attenzione"), System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
     End Sub
