@@ -212,7 +212,7 @@ Public NotInheritable Class ReportFilterForm22
                 ' If no layout loads, nothing is shown and no message appears.
                 If customReport IsNot Nothing Then
                     ' The layout must define PeriodeStart and PeriodeEnd. Otherwise this throws,
-                    ' and the empty Catch hides it.
+                    ' and the Catch shows the error.
                     customReport.Parameters("PeriodeStart").Value = StartDateEdit.EditValue
                     customReport.Parameters("PeriodeEnd").Value = EndDateEdit.EditValue
                     customReport.DataSource = dst
@@ -233,6 +233,7 @@ Public NotInheritable Class ReportFilterForm22
             End If
 
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Perhatian"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Finally also runs after the Exit Sub above, so the cursor is always restored.
             Me.Cursor = Cursors.Arrow
@@ -452,6 +453,8 @@ Public NotInheritable Class ReportFilterForm22
         AddOwnedForm(pageSelector)
         ' Modal, so this form waits until the selector closes.
         pageSelector.ShowDialog()
+        RemoveOwnedForm(pageSelector)
+        pageSelector.Dispose()
     End Sub
 
     Private Sub BrowseButton_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
