@@ -65,7 +65,7 @@ Public Class ReportFilterForm23
             Dim dokumentart = DataAccess2.ConcatenateColumn("SELECT Konto FROM tbl_Standardbericht", ", ", False)
 
             DataAccess.ControlTypeName = "SELECT COUNT(*) FROM " & DataAccess.ExportFolderName & " WHERE Aktiv = 1"
-            BtnStandardQuery.Text = String.Format("Bericht definieren - {0}", TranslationModule.Translate("Standardbericht"), DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
+            BtnStandardQuery.Text = String.Format("Bericht definieren - {0} ({1})", TranslationModule.Translate("Standardbericht"), DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
             ' Comma-separated account list from tbl_Standardbericht. It is inserted as-is into the
             ' IN (...) lists of GetQueryStandard.
             BtnStandardQuery.Tag = dokumentart
