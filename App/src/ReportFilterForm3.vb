@@ -118,7 +118,7 @@ Public Class ReportFilterForm3
     End Function
     Private Function GeneraFiltro() As String
 #Disable Warning BC42016 ' Conversione implicita da "".
-        Return "from " & MainMenuHelper.EditionName & ".mge_tbdivisioni where year(updated_at) between '" & AppHelper.FormatQuotedDate(FromDateEdit.Text) & "' and '" & AppHelper.FormatQuotedDate(ToDateEdit.Text) & "'" & IIf(InfoButton.TabIndex = 0, String.Empty, " and id in (" & InfoButton.Tag & ")") & GeneraQuery()
+        Return "from " & MainMenuHelper.EditionName & ".mge_tbdivisioni where date(updated_at) between '" & AppHelper.FormatQuotedDate(FromDateEdit.Text) & "' and '" & AppHelper.FormatQuotedDate(ToDateEdit.Text) & "'" & IIf(InfoButton.TabIndex = 0, String.Empty, " and id in (" & InfoButton.Tag & ")") & GeneraQuery()
 #Enable Warning BC42016 ' Conversione implicita da "".
     End Function
     Private Sub FirstFilterCheck_CheckedChanged(sender As Object, e As EventArgs) Handles FirstFilterCheck.CheckedChanged
