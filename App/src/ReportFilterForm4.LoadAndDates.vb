@@ -233,6 +233,8 @@ Partial Public NotInheritable Class ReportFilterForm4
         ' As an owned form, the window stays above this form and closes with it.
         Me.AddOwnedForm(selectionForm)
         selectionForm.ShowDialog()
+        Me.RemoveOwnedForm(selectionForm)
+        selectionForm.Dispose()
     End Sub
 
     Private Sub OnSelectedCountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterCombo.EditValueChanged
