@@ -78,10 +78,12 @@ Partial Public NotInheritable Class ReportFilterForm4
 
                 _currentFileName = CallerVerifier.GetString2(-1143713974)
                 LeftSummaryTable = DataAccess2.FillDataTable(_currentFileName, CallerVerifier.GetString2(-1143713548))
-                LeftSummaryTable.PrimaryKey = {LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144746660)), LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144125052)), LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144118778)), LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(LeftSummaryTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0, -1)
-                DataAccess.AddDecimalColumn(LeftSummaryTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
-                For Each row As DataRow In LeftSummaryTable.Rows : DataAccess.FillNullColumnsWithDefaults(row, False) : Next
+                If Not LeftSummaryTable Is Nothing Then
+                    LeftSummaryTable.PrimaryKey = {LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144746660)), LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144125052)), LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144118778)), LeftSummaryTable.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(LeftSummaryTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0, -1)
+                    DataAccess.AddDecimalColumn(LeftSummaryTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
+                    For Each row As DataRow In LeftSummaryTable.Rows : DataAccess.FillNullColumnsWithDefaults(row, False) : Next
+                End If
 
                 _currentFileName = CallerVerifier.GetString2(-1143713569)
                 LeftReferenceTable = DataAccess2.FillDataTable(_currentFileName, CallerVerifier.GetString2(-1143713637))
