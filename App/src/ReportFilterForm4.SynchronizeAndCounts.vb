@@ -217,13 +217,14 @@ Partial Public NotInheritable Class ReportFilterForm4
 
     Private Sub ValidateSelection(sender As Object, e As EventArgs)
         Try
-            ' Any exception ends this handler with no message and no change on screen.
+            ' Any exception ends this handler with its message shown in an alert.
             If AppHelper.AppendMissingLines("epmt_account", New List(Of String)(New String() {"Expense", "Payment", "Vat"}), "Redoney") Then
                 GridHelper.ShowWarningNotice("อนุมัติจ่ายเรียบร้อย !")
             Else
                 GridHelper.ShowTimedAlert("ไม่สามารถส่งข้อมูลนี้ไปยังฐานข้อมูลระบบการบัญชีได้", 10000)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -232,6 +233,8 @@ Partial Public NotInheritable Class ReportFilterForm4
         ' As an owned form, the picker stays above this form and is minimized and closed with it.
         Me.AddOwnedForm(vag)
         vag.ShowDialog()
+        Me.RemoveOwnedForm(vag)
+        vag.Dispose()
     End Sub
 
     Private Sub CountSelectedItems(sender As Object, e As EventArgs) Handles CompanyCodesEdit.EditValueChanged
