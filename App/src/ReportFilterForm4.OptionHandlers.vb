@@ -58,6 +58,7 @@ Partial Public NotInheritable Class ReportFilterForm4
             Dim Body = MailHelper.JoinExistingFilePaths(LihatPerson)
             If LihatPerson.Count = 0 Then
                 XtraMessageBox.Show("Attachment File maksimal 5 File,jumlah maksimal 64 MB", "pengiriman gagal", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
 
             End If
 
@@ -74,7 +75,7 @@ Partial Public NotInheritable Class ReportFilterForm4
 
             Me.HtmlText = Me.HtmlText.Replace("{tgl1}", Format(EndDateEdit.DateTime, "dd-MMM-yy"))
             Me.HtmlText = Me.HtmlText.Replace("{tgl2}", Format(StartDateEdit.DateTime, "dd-MMM-yy"))
-            Me.HtmlText = Me.HtmlText.Replace("{tgl1}   dari ", DataAccess2.ExecuteScalarString("&nbsp"))
+            Me.HtmlText = Me.HtmlText.Replace("{tgl1}   dari ", "&nbsp")
             Dim form As New SnippetEditorForm(Kepada, Carbon2,
                                MailHelper.DefaultSenderAddress,
                                True, Me.HtmlText, Body, Carbon)
