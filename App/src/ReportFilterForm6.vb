@@ -65,7 +65,7 @@ Public NotInheritable Class ReportFilterForm6
     End Sub
 
     ''' <summary>
-    ''' Uses the stored value only when it is earlier than the 01/01/1753 baseline; otherwise the
+    ''' Uses the stored value only when it is later than the 01/01/1753 baseline; otherwise the
     ''' baseline stays and the color is AliceBlue.
     ''' </summary>
     Public Sub ClampStartDate()
@@ -74,7 +74,7 @@ Public NotInheritable Class ReportFilterForm6
             DataAccess.ControlTypeName = "trebuchet_credit"
             Dim val As Object = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
             If val IsNot System.DBNull.Value Then
-                If val < d Then
+                If val > d Then
                     d = val
                 End If
             End If
@@ -198,6 +198,7 @@ Public NotInheritable Class ReportFilterForm6
             End If
 
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("نظام dratatro"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
 
             Me.Cursor = Cursors.Arrow
@@ -384,7 +385,7 @@ Public NotInheritable Class ReportFilterForm6
                 queryValues.Add(item.Value)
             End If
         Next
-        Return String.Join(", ", markers)
+        Return If(markers.Count = 0, "NULL", String.Join(", ", markers))
     End Function
 
     ''' <summary>
@@ -536,8 +537,8 @@ Public NotInheritable Class ReportFilterForm6
 
     ''' <summary>
     ''' Builds three tables: chosen workers, their filtered order lines, and per-order totals. They
-    ''' are linked worker to order by emp_id and order to total by order_num. Returns Nothing on any
-    ''' failure.
+    ''' are linked worker to order by emp_id and order to total by order_num. Any failure is passed
+    ''' on to the caller.
     ''' </summary>
     Private Function BuildRelationDataSet() As DataSet
         Dim ds As DataSet
@@ -582,10 +583,9 @@ Public NotInheritable Class ReportFilterForm6
             End If
             parentColumns = New DataColumn() {ds.Tables("workers").Columns("emp_id")}
             childColumns = New DataColumn() {ds.Tables("orders").Columns("emp_id")}
-            ' This relation uses the default that creates constraints. workers.emp_id must be
-            ' unique, and every orders.emp_id must have a worker row. If either fails, the Catch
-            ' returns Nothing and the report or grid gets no data.
-            relation = New DataRelation("workers_orders", parentColumns, childColumns)
+            ' Created without constraints, so orders whose emp_id has no loaded worker row are
+            ' kept.
+            relation = New DataRelation("workers_orders", parentColumns, childColumns, False)
             ds.Relations.Add(relation)
             parentColumns = New DataColumn() {ds.Tables("orders").Columns("order_num")}
             childColumns = New DataColumn() {ds.Tables("DailyAttendance1").Columns("order_num")}
@@ -595,7 +595,7 @@ Public NotInheritable Class ReportFilterForm6
             ds.Relations.Add(relation)
             Return ds
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
     End Function
 
@@ -629,6 +629,7 @@ Public NotInheritable Class ReportFilterForm6
                 Rpt.ShowPreview()
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("نظام dratatro"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -670,8 +671,8 @@ Public NotInheritable Class ReportFilterForm6
                 frm.Show()
             End If
         Catch ex As Exception
-            ' Unlike the other buttons, this one reports errors. A Nothing data set from
-            ' BuildRelationDataSet is passed on unchanged.
+            ' This button reports errors, including those passed on from
+            ' BuildRelationDataSet.
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("نظام dratatro"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
 
