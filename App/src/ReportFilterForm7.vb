@@ -139,10 +139,10 @@ Public NotInheritable Class ReportFilterForm7
                     If ShowDetailCheck.Checked = False Then
                         Dim det As New DevExpress.XtraReports.UI.DetailBand
                         det = report.Report.Bands.GetBandByType(GetType(DevExpress.XtraReports.UI.DetailBand))
-                        det.Visible = False
+                        If det IsNot Nothing Then det.Visible = False
                         Dim hed As New DevExpress.XtraReports.UI.GroupHeaderBand
                         hed = report.Report.Bands(DevExpress.XtraReports.UI.BandKind.GroupHeader)
-                        hed.Visible = False
+                        If hed IsNot Nothing Then hed.Visible = False
                     End If
                     TranslationModule.TranslateReport(report)
                     DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(report)
@@ -164,7 +164,8 @@ Public NotInheritable Class ReportFilterForm7
                 TranslationModule.TranslateReport(aging)
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(aging)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Cursor = Cursors.Arrow
         End Try
@@ -318,6 +319,7 @@ Public NotInheritable Class ReportFilterForm7
         Dim selector As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, OpenPreviewButton, TranslationModule.Translate("Customer"))
         Me.AddOwnedForm(selector)
         selector.ShowDialog()
+        selector.Dispose()
     End Sub
 
     Private Sub ClearSearchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearSearchButton.Click
