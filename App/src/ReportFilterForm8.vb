@@ -153,7 +153,8 @@ Public Class ReportFilterForm8
             Me.Refresh()
             ProgressBar.Properties.Step = 1
             ProgressBar.Properties.PercentView = False
-            ProgressBar.Properties.Maximum = Convert.ToInt32(BrowseButton.Text.Replace("Filter", String.Empty).Replace(CallerVerifier.GetString2(-1144074022), String.Empty).Replace(CallerVerifier.GetString2(-1144100262), String.Empty))
+            Dim maxCount As Integer
+            If Integer.TryParse(System.Text.RegularExpressions.Regex.Match(BrowseButton.Text, "\d+", System.Text.RegularExpressions.RegexOptions.RightToLeft).Value, maxCount) Then ProgressBar.Properties.Maximum = maxCount
             ProgressBar.Properties.Minimum = 0
             ProgressBar.EditValue = 0
 
@@ -166,188 +167,194 @@ Public Class ReportFilterForm8
             Dim dr As DataRow
             If DataAccess.IsDirty Then
                 Dim rsT As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sSQL, True)
-                Dim rsTX As SqlDataReader
-                Dim Rt, rt2, rtio As Decimal
-                Dim Lanjutkan As Boolean
-                If rsT.HasRows Then
-                    Application.DoEvents()
-                    Dim idx As Integer = 0
-                    While rsT.Read()
-                        dr = Tbl.NewRow
-                        idx = idx + 1
-                        ProgressBar.PerformStep()
-                        dr("Urut") = idx
-                        dr("Karyawan") = rsT("Urut")
-                        dr(CallerVerifier.GetString2(-1144246835)) = rsT("NIK")
-                        dr(CallerVerifier.GetString2(-1144246832)) = rsT("Nama")
-                        dr("Departemen") = rsT(CallerVerifier.GetString2(-1144122413))
-                        dr(CallerVerifier.GetString2(-1144231946)) = rsT("Mandor")
-                        dr("Punishment") = rsT("Bagian")
-                        dr("Kelompok") = rsT("Gologan")
-                        cVar.Clear()
-                        cVar.Add(FirstFilterList.EditValue)
-                        'Sumber Rasio Bulan Sebelum
-                        sSQL = CallerVerifier.GetString2(-1144840396) & rsT("Urut") & CallerVerifier.GetString2(-1144790572) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
-                            CallerVerifier.GetString2(-1144790676) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
-                            CallerVerifier.GetString2(-1144155616) & CallerVerifier.GetString2(-1144790733)
+                Try
+                    Dim rsTX As SqlDataReader
+                    Dim Rt, rt2, rtio As Decimal
+                    Dim Lanjutkan As Boolean
+                    If rsT.HasRows Then
+                        Application.DoEvents()
+                        Dim idx As Integer = 0
+                        While rsT.Read()
+                            dr = Tbl.NewRow
+                            idx = idx + 1
+                            ProgressBar.PerformStep()
+                            dr("Urut") = idx
+                            dr("Karyawan") = rsT("Urut")
+                            dr(CallerVerifier.GetString2(-1144246835)) = rsT("NIK")
+                            dr(CallerVerifier.GetString2(-1144246832)) = rsT("Nama")
+                            dr("Departemen") = rsT(CallerVerifier.GetString2(-1144122413))
+                            dr(CallerVerifier.GetString2(-1144231946)) = rsT("Mandor")
+                            dr("Punishment") = rsT("Bagian")
+                            dr("Kelompok") = rsT("Gologan")
+                            cVar.Clear()
+                            cVar.Add(FirstFilterList.EditValue)
+                            'Sumber Rasio Bulan Sebelum
+                            sSQL = CallerVerifier.GetString2(-1144840396) & rsT("Urut") & CallerVerifier.GetString2(-1144790572) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
+                                CallerVerifier.GetString2(-1144790676) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
+                                CallerVerifier.GetString2(-1144155616) & CallerVerifier.GetString2(-1144790733)
 
-                        rsTX = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sSQL, True)
-                        If rsTX.HasRows Then
-                            rsTX.Read()
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
-                                Rt = CDec(rsTX("GajiDibayar"))
-                            Else
-                                Rt = 0
+                            rsTX = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sSQL, True)
+                            If rsTX.HasRows Then
+                                rsTX.Read()
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
+                                    Rt = CDec(rsTX("GajiDibayar"))
+                                Else
+                                    Rt = 0
+                                End If
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
+                                    rt2 = CDec(rsTX("GajiPokokBln"))
+                                Else
+                                    rt2 = 0
+                                End If
+                                If Rt <> 0 Then
+                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                Else
+                                    rtio = 0
+                                End If
+                                dr("Rasio Bulan Sebelum") = rtio
+                                total = total + rt2
+                                totals = totals + Rt
                             End If
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
-                                rt2 = CDec(rsTX("GajiPokokBln"))
-                            Else
-                                rt2 = 0
-                            End If
-                            If Rt <> 0 Then
-                                rtio = Math.Round(CDec(rt2 / Rt), 4)
-                            Else
-                                rtio = 0
-                            End If
-                            dr("Rasio Bulan Sebelum") = rtio
-                            total = total + rt2
-                            totals = totals + Rt
                             rsTX.Close()
-                        End If
 
-                        'Sumber Rasio Bulan Berjalan
-                        cVar.Clear()
-                        cVar.Add(SecondFilterList.EditValue)
-                        sSQL = CallerVerifier.GetString2(-1144790290) & rsT("Urut") & CallerVerifier.GetString2(-1144790133) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
-                            CallerVerifier.GetString2(-1144790196) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
-                            CallerVerifier.GetString2(-1144155616) & CallerVerifier.GetString2(-1144790247)
+                            'Sumber Rasio Bulan Berjalan
+                            cVar.Clear()
+                            cVar.Add(SecondFilterList.EditValue)
+                            sSQL = CallerVerifier.GetString2(-1144790290) & rsT("Urut") & CallerVerifier.GetString2(-1144790133) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
+                                CallerVerifier.GetString2(-1144790196) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
+                                CallerVerifier.GetString2(-1144155616) & CallerVerifier.GetString2(-1144790247)
 
-                        rsTX = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sSQL, True)
-                        If rsTX.HasRows Then
-                            rsTX.Read()
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
-                                Rt = CDec(rsTX("GajiDibayar"))
-                            Else
-                                Rt = 0
+                            rsTX = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sSQL, True)
+                            If rsTX.HasRows Then
+                                rsTX.Read()
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
+                                    Rt = CDec(rsTX("GajiDibayar"))
+                                Else
+                                    Rt = 0
+                                End If
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
+                                    rt2 = CDec(rsTX("GajiPokokBln"))
+                                Else
+                                    rt2 = 0
+                                End If
+                                If Rt <> 0 Then
+                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                Else
+                                    rtio = 0
+                                End If
+                                dr("Rasio Bulan Berjalan") = rtio
+                                totals1 = totals1 + rt2
+                                totalHari = totalHari + Rt
                             End If
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
-                                rt2 = CDec(rsTX("GajiPokokBln"))
-                            Else
-                                rt2 = 0
-                            End If
-                            If Rt <> 0 Then
-                                rtio = Math.Round(CDec(rt2 / Rt), 4)
-                            Else
-                                rtio = 0
-                            End If
-                            dr("Rasio Bulan Berjalan") = rtio
-                            totals1 = totals1 + rt2
-                            totalHari = totalHari + Rt
                             rsTX.Close()
-                        End If
 
-                        If dr("Rasio Bulan Berjalan") = 0 Then dr(CallerVerifier.GetString2(-1144842277)) = 1 Else dr(CallerVerifier.GetString2(-1144842277)) = dr("Rasio Bulan Sebelum") / dr("Rasio Bulan Berjalan") - 1
-                        Lanjutkan = True
-                        If Not ExcludeZeroValueCheck.Checked = True And dr("Rasio Bulan Sebelum") = 0 Then Lanjutkan = False
-                        If Not ExcludeZeroCountCheck.Checked = True And dr("Rasio Bulan Berjalan") = 0 Then Lanjutkan = False
-                        'Menambahkan rows
-                        If Lanjutkan = True Then Tbl.Rows.Add(dr)
+                            If dr("Rasio Bulan Berjalan") = 0 Then dr(CallerVerifier.GetString2(-1144842277)) = 1 Else dr(CallerVerifier.GetString2(-1144842277)) = dr("Rasio Bulan Sebelum") / dr("Rasio Bulan Berjalan") - 1
+                            Lanjutkan = True
+                            If Not ExcludeZeroValueCheck.Checked = True And dr("Rasio Bulan Sebelum") = 0 Then Lanjutkan = False
+                            If Not ExcludeZeroCountCheck.Checked = True And dr("Rasio Bulan Berjalan") = 0 Then Lanjutkan = False
+                            'Menambahkan rows
+                            If Lanjutkan = True Then Tbl.Rows.Add(dr)
 
-                    End While
+                        End While
+                    End If
+                Finally
                     rsT.Close()
-                End If
+                End Try
             Else
                 Dim rsT As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSQL, True)
-                Dim rsTX As OleDbDataReader
-                Dim Rt, rt2, rtio As Decimal
-                Dim Lanjutkan As Boolean
-                If rsT.HasRows Then
-                    Application.DoEvents()
-                    Dim idx As Integer = 0
-                    While rsT.Read()
-                        dr = Tbl.NewRow
-                        idx = idx + 1
-                        ProgressBar.PerformStep()
-                        dr("Urut") = idx
-                        dr("Karyawan") = rsT("Urut")
-                        dr(CallerVerifier.GetString2(-1144246835)) = rsT("NIK")
-                        dr(CallerVerifier.GetString2(-1144246832)) = rsT("Nama")
-                        dr("Departemen") = rsT(CallerVerifier.GetString2(-1144122413))
-                        dr(CallerVerifier.GetString2(-1144231946)) = rsT("Mandor")
-                        dr("Punishment") = rsT("Bagian")
-                        dr("Kelompok") = rsT("Gologan")
-                        cVar.Clear()
-                        cVar.Add(FirstFilterList.EditValue)
-                        'Sumber Rasio Bulan Sebelum
-                        sSQL = CallerVerifier.GetString2(-1144789770) & rsT("Urut") & CallerVerifier.GetString2(-1144789616) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
-                            CallerVerifier.GetString2(-1144790676) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
-                            CallerVerifier.GetString2(-1144153456)
+                Try
+                    Dim rsTX As OleDbDataReader
+                    Dim Rt, rt2, rtio As Decimal
+                    Dim Lanjutkan As Boolean
+                    If rsT.HasRows Then
+                        Application.DoEvents()
+                        Dim idx As Integer = 0
+                        While rsT.Read()
+                            dr = Tbl.NewRow
+                            idx = idx + 1
+                            ProgressBar.PerformStep()
+                            dr("Urut") = idx
+                            dr("Karyawan") = rsT("Urut")
+                            dr(CallerVerifier.GetString2(-1144246835)) = rsT("NIK")
+                            dr(CallerVerifier.GetString2(-1144246832)) = rsT("Nama")
+                            dr("Departemen") = rsT(CallerVerifier.GetString2(-1144122413))
+                            dr(CallerVerifier.GetString2(-1144231946)) = rsT("Mandor")
+                            dr("Punishment") = rsT("Bagian")
+                            dr("Kelompok") = rsT("Gologan")
+                            cVar.Clear()
+                            cVar.Add(FirstFilterList.EditValue)
+                            'Sumber Rasio Bulan Sebelum
+                            sSQL = CallerVerifier.GetString2(-1144789770) & rsT("Urut") & CallerVerifier.GetString2(-1144789616) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
+                                CallerVerifier.GetString2(-1144790676) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
+                                CallerVerifier.GetString2(-1144153456)
 
-                        rsTX = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSQL, True)
-                        If rsTX.HasRows Then
-                            rsTX.Read()
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
-                                Rt = CDec(rsTX("GajiDibayar"))
-                            Else
-                                Rt = 0
+                            rsTX = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSQL, True)
+                            If rsTX.HasRows Then
+                                rsTX.Read()
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
+                                    Rt = CDec(rsTX("GajiDibayar"))
+                                Else
+                                    Rt = 0
+                                End If
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
+                                    rt2 = CDec(rsTX("GajiPokokBln"))
+                                Else
+                                    rt2 = 0
+                                End If
+                                If Rt <> 0 Then
+                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                Else
+                                    rtio = 0
+                                End If
+                                dr("Rasio Bulan Sebelum") = rtio
+                                total = total + rt2
+                                totals = totals + Rt
                             End If
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
-                                rt2 = CDec(rsTX("GajiPokokBln"))
-                            Else
-                                rt2 = 0
-                            End If
-                            If Rt <> 0 Then
-                                rtio = Math.Round(CDec(rt2 / Rt), 4)
-                            Else
-                                rtio = 0
-                            End If
-                            dr("Rasio Bulan Sebelum") = rtio
-                            total = total + rt2
-                            totals = totals + Rt
                             rsTX.Close()
-                        End If
 
-                        'Sumber Rasio Bulan Berjalan
-                        cVar.Clear()
-                        cVar.Add(SecondFilterList.EditValue)
-                        sSQL = CallerVerifier.GetString2(-1144789671) & rsT("Urut") & CallerVerifier.GetString2(-1144789012) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
-                            CallerVerifier.GetString2(-1144790196) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
-                            CallerVerifier.GetString2(-1144153456)
+                            'Sumber Rasio Bulan Berjalan
+                            cVar.Clear()
+                            cVar.Add(SecondFilterList.EditValue)
+                            sSQL = CallerVerifier.GetString2(-1144789671) & rsT("Urut") & CallerVerifier.GetString2(-1144789012) & AppHelper.QuoteCommaSeparatedValues(AppHelper.JoinNonBlank(cVar)) &
+                                CallerVerifier.GetString2(-1144790196) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(EndDateEdit.Text) &
+                                CallerVerifier.GetString2(-1144153456)
 
-                        rsTX = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSQL, True)
-                        If rsTX.HasRows Then
-                            rsTX.Read()
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
-                                Rt = CDec(rsTX("GajiDibayar"))
-                            Else
-                                Rt = 0
+                            rsTX = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSQL, True)
+                            If rsTX.HasRows Then
+                                rsTX.Read()
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiDibayar")) Then
+                                    Rt = CDec(rsTX("GajiDibayar"))
+                                Else
+                                    Rt = 0
+                                End If
+                                If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
+                                    rt2 = CDec(rsTX("GajiPokokBln"))
+                                Else
+                                    rt2 = 0
+                                End If
+                                If Rt <> 0 Then
+                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                Else
+                                    rtio = 0
+                                End If
+                                dr("Rasio Bulan Berjalan") = rtio
+                                totals1 = totals1 + rt2
+                                totalHari = totalHari + Rt
                             End If
-                            If Not AppHelper.IsNullOrEmptyValue(rsTX("GajiPokokBln")) Then
-                                rt2 = CDec(rsTX("GajiPokokBln"))
-                            Else
-                                rt2 = 0
-                            End If
-                            If Rt <> 0 Then
-                                rtio = Math.Round(CDec(rt2 / Rt), 4)
-                            Else
-                                rtio = 0
-                            End If
-                            dr("Rasio Bulan Berjalan") = rtio
-                            totals1 = totals1 + rt2
-                            totalHari = totalHari + Rt
                             rsTX.Close()
-                        End If
 
-                        If dr("Rasio Bulan Berjalan") = 0 Then dr(CallerVerifier.GetString2(-1144842277)) = 1 Else dr(CallerVerifier.GetString2(-1144842277)) = dr("Rasio Bulan Sebelum") / dr("Rasio Bulan Berjalan") - 1
-                        Lanjutkan = True
-                        If Not ExcludeZeroValueCheck.Checked = True And dr("Rasio Bulan Sebelum") = 0 Then Lanjutkan = False
-                        If Not ExcludeZeroCountCheck.Checked = True And dr("Rasio Bulan Berjalan") = 0 Then Lanjutkan = False
-                        'Menambahkan rows
-                        If Lanjutkan = True Then Tbl.Rows.Add(dr)
+                            If dr("Rasio Bulan Berjalan") = 0 Then dr(CallerVerifier.GetString2(-1144842277)) = 1 Else dr(CallerVerifier.GetString2(-1144842277)) = dr("Rasio Bulan Sebelum") / dr("Rasio Bulan Berjalan") - 1
+                            Lanjutkan = True
+                            If Not ExcludeZeroValueCheck.Checked = True And dr("Rasio Bulan Sebelum") = 0 Then Lanjutkan = False
+                            If Not ExcludeZeroCountCheck.Checked = True And dr("Rasio Bulan Berjalan") = 0 Then Lanjutkan = False
+                            'Menambahkan rows
+                            If Lanjutkan = True Then Tbl.Rows.Add(dr)
 
-                    End While
+                        End While
+                    End If
+                Finally
                     rsT.Close()
-                End If
+                End Try
             End If
 
             If totals <> 0 Then
@@ -463,8 +470,8 @@ Public Class ReportFilterForm8
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
-
+        Catch exp As Exception
+            XtraMessageBox.Show(exp.Message.ToString)
         Finally
             Cursor = Cursors.Arrow
         End Try
