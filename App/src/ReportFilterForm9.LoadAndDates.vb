@@ -341,6 +341,10 @@ Partial Public NotInheritable Class ReportFilterForm9
 		Me.AddOwnedForm(selectionForm)
 
 		selectionForm.ShowDialog()
+
+		Me.RemoveOwnedForm(selectionForm)
+
+		selectionForm.Dispose()
 	End Sub
 
 
