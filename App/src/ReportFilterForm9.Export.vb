@@ -68,13 +68,15 @@ Partial Public NotInheritable Class ReportFilterForm9
 
             Try
                 ' A False result shows the collected import messages and stops. An exception
-                ' thrown by ImportRecords is swallowed, and the export continues.
+                ' thrown by ImportRecords is shown, and the export stops.
                 If Not ImportRecords() Then
                     NotesField22.Text = _errorText
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143703669)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-            Catch
+            Catch ex As Exception
+                GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+                Exit Sub
             End Try
 
             ' The merge calls in the Finally pass the same encoding name, so the merged files use
@@ -487,6 +489,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                                     ' lines: the header total is the sum of the rounded
                                                     ' line values.
                                                     noteQty += Math.Round(noteDetailRow(CallerVerifier.GetString2(-1144010669)), 2, MidpointRounding.AwayFromZero)
+                                                    If noteLines.Length > 0 Then noteLines &= CallerVerifier.GetString2(-1144108132)
 
                                                     noteLines &= lineNumber.ToString.PadRight(2, " "c) & _formTitle & TextUtil.FitToWidth(noteDetailRow(CallerVerifier.GetString2(-1143702776)).ToString, 20, True) & _formTitle & Format(noteRow(CallerVerifier.GetString2(-1144099425)), CallerVerifier.GetString2(-1143703363)).ToString.PadRight(8, " "c) & _formTitle
                                                     noteLines &= TextUtil.FitToWidth(noteRow(CallerVerifier.GetString2(-1143702642)).ToString, 2, True) & _formTitle & TextUtil.FitToWidth(noteDetailRow(CallerVerifier.GetString2(-1143702299)).ToString & CallerVerifier.GetString2(-1144118488) & noteRow(CallerVerifier.GetString2(-1144102463)).ToString, 40, True) & _formTitle
@@ -505,10 +508,9 @@ Partial Public NotInheritable Class ReportFilterForm9
                                         Next
 
                                         If matchCount > 0 Then
-                                            ' The header and all its lines are joined into one
-                                            ' string and written by a single WriteLine, so only
-                                            ' one line terminator is appended, after the last
-                                            ' line.
+                                            ' The header and all its lines, each on a line of
+                                            ' its own, are joined into one string and written by
+                                            ' a single WriteLine.
                                             noteHeader = noteHeader.Replace(CallerVerifier.GetString2(-1143702704), TextUtil.FitToWidth(Math.Round(noteQty, 2, MidpointRounding.AwayFromZero).ToString, 20, False)) & noteLines
                                             ordersWriter.WriteLine(noteHeader)
                                         End If
@@ -780,11 +782,10 @@ Partial Public NotInheritable Class ReportFilterForm9
                                                 itemLine &= TextUtil.FitToWidth(ruleRow(CallerVerifier.GetString2(-1143701603)).ToString, 2, True) & _formTitle & TextUtil.FitToWidth(ruleRow(CallerVerifier.GetString2(-1143701741)), 20, True) & New String(" "c, 20) & _formTitle
                                                 itemLine &= TextUtil.FitToWidth(ruleRow(CallerVerifier.GetString2(-1144105497)).ToString, 8, True) & _formTitle & TextUtil.FitToWidth(Math.Round(ruleRow(CallerVerifier.GetString2(-1143703489)), 2, MidpointRounding.AwayFromZero).ToString, 20, False) & _formTitle
 
-                                                ' This line's flag is read from a column other than
-                                                ' the factor used in the condition and product of
-                                                ' this pair. It is not the opposite of the previous
-                                                ' line.
-                                                If ruleRow(CallerVerifier.GetString2(-1143703542)) = -1 Then
+                                                ' This line's flag is read from the factor used in
+                                                ' the condition and product of this pair. It is not
+                                                ' the opposite of the previous line.
+                                                If ruleRow(CallerVerifier.GetString2(-1143701758)) = -1 Then
                                                     ruleState = 0
                                                 Else
                                                     ruleState = 1
@@ -895,6 +896,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                                                     lineNumber += 1
                                                     matchCount += 1
                                                     noteQty += Math.Round(contractDetailRow(CallerVerifier.GetString2(-1144010669)), 2, MidpointRounding.AwayFromZero)
+                                                    If noteLines.Length > 0 Then noteLines &= CallerVerifier.GetString2(-1144108132)
 
                                                     noteLines &= lineNumber.ToString.PadRight(2, " "c) & _formTitle & TextUtil.FitToWidth(contractDetailRow(CallerVerifier.GetString2(-1143702776)).ToString, 20, True) & _formTitle & Format(contractRow(CallerVerifier.GetString2(-1144099425)), CallerVerifier.GetString2(-1143703363)).ToString.PadRight(8, " "c) & _formTitle
                                                     noteLines &= TextUtil.FitToWidth(contractRow(CallerVerifier.GetString2(-1143702642)).ToString, 2, True) & _formTitle & TextUtil.FitToWidth(contractDetailRow(CallerVerifier.GetString2(-1143717357)).ToString, 20, True) & New String(" "c, 20) & _formTitle
@@ -1010,21 +1012,29 @@ Partial Public NotInheritable Class ReportFilterForm9
                 GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
                 NotesField22.Text = _errorText
 
-                ordersWriter.Flush()
-                ordersStream.Flush()
-                ordersStream.Close()
+                If ordersStream.CanWrite Then
+                    ordersWriter.Flush()
+                    ordersStream.Flush()
+                    ordersStream.Close()
+                End If
 
-                customersWriter.Flush()
-                customersStream.Flush()
-                customersStream.Close()
+                If customersStream.CanWrite Then
+                    customersWriter.Flush()
+                    customersStream.Flush()
+                    customersStream.Close()
+                End If
 
-                rulesWriter.Flush()
-                rulesStream.Flush()
-                rulesStream.Close()
+                If rulesStream.CanWrite Then
+                    rulesWriter.Flush()
+                    rulesStream.Flush()
+                    rulesStream.Close()
+                End If
 
-                ruleCustomersWriter.Flush()
-                ruleCustomersStream.Flush()
-                ruleCustomersStream.Close()
+                If ruleCustomersStream.CanWrite Then
+                    ruleCustomersWriter.Flush()
+                    ruleCustomersStream.Flush()
+                    ruleCustomersStream.Close()
+                End If
 
             Finally
 
@@ -1073,6 +1083,10 @@ Partial Public NotInheritable Class ReportFilterForm9
             ' Exceptions raised while opening the files or inside the inner Finally end up here.
             NotesField22.Text = _errorText
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+            If ordersStream IsNot Nothing Then ordersStream.Close()
+            If customersStream IsNot Nothing Then customersStream.Close()
+            If rulesStream IsNot Nothing Then rulesStream.Close()
+            If ruleCustomersStream IsNot Nothing Then ruleCustomersStream.Close()
 
         Finally
 
