@@ -45,12 +45,14 @@ Partial Public NotInheritable Class ReportFilterForm9
                 End If
                 _exportPath = CallerVerifier.GetString2(-1143713974)
                 _dataTableCache4 = DataAccess2.FillDataTable(_exportPath, CallerVerifier.GetString2(-1143713548))
-                _dataTableCache4.PrimaryKey = New DataColumn() {_dataTableCache4.Columns(CallerVerifier.GetString2(-1144746660)), _dataTableCache4.Columns(CallerVerifier.GetString2(-1144125052)), _dataTableCache4.Columns(CallerVerifier.GetString2(-1144118778)), _dataTableCache4.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(_dataTableCache4, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
-                DataAccess.AddDecimalColumn(_dataTableCache4, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
-                For Each row As DataRow In _dataTableCache4.Rows
-                    DataAccess.FillNullColumnsWithDefaults(row, False)
-                Next
+                If _dataTableCache4 IsNot Nothing Then
+                    _dataTableCache4.PrimaryKey = New DataColumn() {_dataTableCache4.Columns(CallerVerifier.GetString2(-1144746660)), _dataTableCache4.Columns(CallerVerifier.GetString2(-1144125052)), _dataTableCache4.Columns(CallerVerifier.GetString2(-1144118778)), _dataTableCache4.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(_dataTableCache4, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
+                    DataAccess.AddDecimalColumn(_dataTableCache4, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
+                    For Each row As DataRow In _dataTableCache4.Rows
+                        DataAccess.FillNullColumnsWithDefaults(row, False)
+                    Next
+                End If
                 _exportPath = CallerVerifier.GetString2(-1143713569)
                 _dataTableCache5 = DataAccess2.FillDataTable(_exportPath, CallerVerifier.GetString2(-1143713637))
                 If _dataTableCache5 IsNot Nothing Then
@@ -102,7 +104,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             End If
                         Next
                     End If
-                    If _dataTableCache8 Is Nothing Then _dataTableCache8 = _dataTableCache9.Copy()
+                    If _dataTableCache8 Is Nothing AndAlso _dataTableCache9 IsNot Nothing Then _dataTableCache8 = _dataTableCache9.Copy()
                 End If
             End If
             If OptionCheck53.Checked Then
@@ -137,12 +139,14 @@ Partial Public NotInheritable Class ReportFilterForm9
                 End If
                 _exportPath = CallerVerifier.GetString2(-1143724912)
                 _dataTableCache13 = DataAccess2.FillDataTable(_exportPath, CallerVerifier.GetString2(-1143713548))
-                _dataTableCache13.PrimaryKey = New DataColumn() {_dataTableCache13.Columns(CallerVerifier.GetString2(-1144746660)), _dataTableCache13.Columns(CallerVerifier.GetString2(-1144125052)), _dataTableCache13.Columns(CallerVerifier.GetString2(-1144118778)), _dataTableCache13.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(_dataTableCache13, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
-                DataAccess.AddDecimalColumn(_dataTableCache13, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
-                For Each row As DataRow In _dataTableCache13.Rows
-                    DataAccess.FillNullColumnsWithDefaults(row, False)
-                Next
+                If _dataTableCache13 IsNot Nothing Then
+                    _dataTableCache13.PrimaryKey = New DataColumn() {_dataTableCache13.Columns(CallerVerifier.GetString2(-1144746660)), _dataTableCache13.Columns(CallerVerifier.GetString2(-1144125052)), _dataTableCache13.Columns(CallerVerifier.GetString2(-1144118778)), _dataTableCache13.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(_dataTableCache13, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
+                    DataAccess.AddDecimalColumn(_dataTableCache13, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
+                    For Each row As DataRow In _dataTableCache13.Rows
+                        DataAccess.FillNullColumnsWithDefaults(row, False)
+                    Next
+                End If
                 If ChoiceList29.EditValue.ToString.Length > 0 Then
                     _exportPath = CallerVerifier.GetString2(-1143725028) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143724715) & AppHelper.FormatQuotedDate(DateField07.Text) & CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(DateField06.Text) & CallerVerifier.GetString2(-1144100262) & IIf(ChoiceList29.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & ChoiceList29.EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) & CallerVerifier.GetString2(-1143725285) & IIf(IsSecondListUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & ChoiceList32.EditValue & CallerVerifier.GetString2(-1144051193)) & CallerVerifier.GetString2(-1143723873) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143723604) & CallerVerifier.GetString2(-1143723647)
                     _dataTableCache16 = DataAccess2.FillDataTable(_exportPath, CallerVerifier.GetString2(-1143723649))
@@ -166,7 +170,7 @@ Partial Public NotInheritable Class ReportFilterForm9
                             End If
                         Next
                     End If
-                    If _dataTableCache16 Is Nothing Then _dataTableCache16 = _dataTableCache17.Copy()
+                    If _dataTableCache16 Is Nothing AndAlso _dataTableCache17 IsNot Nothing Then _dataTableCache16 = _dataTableCache17.Copy()
                 End If
                 If ChoiceList32.EditValue.ToString.Length > 0 Then
                     _exportPath = CallerVerifier.GetString2(-1143675605) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143676218), CallerVerifier.GetString2(-1143727415)) & CallerVerifier.GetString2(-1143674907) & AppHelper.FormatQuotedDate(DateField07.Text) & CallerVerifier.GetString2(-1143723198) & AppHelper.FormatQuotedDate(DateField06.Text) & CallerVerifier.GetString2(-1144100262) & IIf(ChoiceList34.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1143723220) & ChoiceList34.EditValue.ToString & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1143723237)) & IIf(IsSecondListUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & ChoiceList32.EditValue & CallerVerifier.GetString2(-1144051193)) & CallerVerifier.GetString2(-1143722768)
