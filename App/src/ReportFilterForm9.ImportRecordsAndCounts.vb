@@ -216,7 +216,7 @@ Partial Class ReportFilterForm9
 
     ''' <summary>
     ''' The helper's Boolean result chooses between a warning notice and a timed alert. Any
-    ''' exception is swallowed, so a failure shows nothing.
+    ''' exception shows its message in a timed alert.
     ''' </summary>
     Private Sub CheckOptionsAndNotify(sender As Object, e As EventArgs)
         Try
@@ -226,6 +226,7 @@ Partial Class ReportFilterForm9
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143720943), 10000)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -235,6 +236,7 @@ Partial Class ReportFilterForm9
         Dim pickerForm As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, ChoiceList32, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         AddOwnedForm(pickerForm)
         pickerForm.ShowDialog()
+        pickerForm.Dispose()
     End Sub
 
     Private Sub UpdateSelectionCount(sender As Object, e As EventArgs) Handles ChoiceList32.EditValueChanged
