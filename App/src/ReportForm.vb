@@ -87,8 +87,8 @@ Public NotInheritable Class ReportForm
             ' at the end is shown and the grid is left unchanged.
             Dim grIdSayisi As Integer = DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM aciklamaGruplari WHERE rowguid = '" & tid & "'")
             If grIdSayisi > 0 Then
-                Dim AcikGrubuId As Integer = DataAccess2.ExecuteScalarInt("SELECT aciklamaGrubuId FROM aciklamaGruplari WHERE rowguid = '" & grIdSayisi & "'")
-                Dim AltAciklamaGrupSayisi As Integer = DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM aciklamaGruplariDetay WHERE aciklamaGrubuId = '" & grIdSayisi & "'")
+                Dim AcikGrubuId As Integer = DataAccess2.ExecuteScalarInt("SELECT aciklamaGrubuId FROM aciklamaGruplari WHERE rowguid = '" & tid & "'")
+                Dim AltAciklamaGrupSayisi As Integer = DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM aciklamaGruplariDetay WHERE aciklamaGrubuId = '" & AcikGrubuId & "'")
                 '***************************************
                 ' AÇIKLAMA LİSTESİ GETİR
                 '***************************************
@@ -101,7 +101,7 @@ Public NotInheritable Class ReportForm
                     Exit Sub
                 End If
 
-                where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AcikGrubuId & "'"
+                where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AcikGrubuId & "' ORDER BY aciklamaId"
                 Dim sagListe2 As List(Of String) = DataAccess2.ReadStringList(where)
                 ' Subgroup lists are read only when the detail count is above zero. Otherwise
                 ' sagListe and altAciklamalar stay Nothing and only the flat row branch is used.
@@ -112,7 +112,7 @@ Public NotInheritable Class ReportForm
                         XtraMessageBox.Show(TranslationModule.Translate("Hiç alt açıklama girilmemiş!"), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If
-                    where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AltAciklamaGrupSayisi & "'"
+                    where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AltAciklamaGrupSayisi & "' ORDER BY aciklamaId"
                     altAciklamalar = DataAccess2.ReadStringList(where)
                 End If
                 If AltAciklamaGrupSayisi = 0 Then
@@ -325,8 +325,8 @@ Public NotInheritable Class ReportForm
 
                 ' This pass runs after all four voucher totals are in, so every row's totals use
                 ' the final amounts. Rows with no vouchers keep 0 from the initial fill.
-                Try
-                    For Each dr In dt.Rows
+                For Each dr In dt.Rows
+                    Try
                         dr.BeginEdit()
                         dr("alacakToplamTutar") = dr("alacakUsdTutar") + dr("alacakTutar")
                         dr("odemeToplamTutar") = dr("odemeUsdTutar") + dr("odemeTutar")
@@ -334,10 +334,10 @@ Public NotInheritable Class ReportForm
                         ' example, 150.00 - 40.00 gives 110.00.
                         dr("kargoRs") = dr("alacakToplamTutar") - dr("odemeToplamTutar")
                         dr.EndEdit()
-                    Next
-                Catch
-
-                End Try
+                    Catch
+                        dr.CancelEdit()
+                    End Try
+                Next
 
                 ' Sorting the table's DefaultView before binding is what orders the grid by
                 ' description, because binding a DataTable shows its DefaultView.
@@ -436,8 +436,8 @@ Public NotInheritable Class ReportForm
 
             Dim grIdSayisi As Integer = DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM aciklamaGruplari WHERE rowguid = '" & tid & "'")
             If grIdSayisi > 0 Then
-                Dim AcikGrubuId As Integer = DataAccess2.ExecuteScalarInt("SELECT aciklamaGrubuId FROM aciklamaGruplari WHERE rowguid = '" & grIdSayisi & "'")
-                Dim AltAciklamaGrupSayisi As Integer = DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM aciklamaGruplariDetay WHERE aciklamaGrubuId = '" & grIdSayisi & "'")
+                Dim AcikGrubuId As Integer = DataAccess2.ExecuteScalarInt("SELECT aciklamaGrubuId FROM aciklamaGruplari WHERE rowguid = '" & tid & "'")
+                Dim AltAciklamaGrupSayisi As Integer = DataAccess2.ExecuteScalarInt("SELECT COUNT(*) FROM aciklamaGruplariDetay WHERE aciklamaGrubuId = '" & AcikGrubuId & "'")
                 '***************************************
                 ' AÇIKLAMA LİSTESİ GETİR
                 '***************************************
@@ -448,7 +448,7 @@ Public NotInheritable Class ReportForm
                     Exit Sub
                 End If
 
-                where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AcikGrubuId & "'"
+                where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AcikGrubuId & "' ORDER BY aciklamaId"
                 sagListe2 = DataAccess2.ReadStringList(where)
 
                 If AltAciklamaGrupSayisi > 0 Then
@@ -458,7 +458,7 @@ Public NotInheritable Class ReportForm
                         XtraMessageBox.Show(TranslationModule.Translate("Hiç alt açıklama girilmemiş!"), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If
-                    where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AltAciklamaGrupSayisi & "'"
+                    where = "SELECT aciklama FROM aciklamalar WHERE aciklamaTur ='0' AND aciklamaGrubuId = '" & AltAciklamaGrupSayisi & "' ORDER BY aciklamaId"
                     altAciklamalar = DataAccess2.ReadStringList(where)
                 End If
 
