@@ -214,7 +214,8 @@ Public NotInheritable Class ReportForm3
                     Try
                         affected = 0
                         DataAccess2.ExecuteNonQueryWithProgress(updateSql, String.Empty, affected, 30)
-                    Catch
+                    Catch ex As Exception
+                        GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                     End Try
                     totalAffected = totalAffected + affected
                 Next
@@ -277,6 +278,7 @@ Public NotInheritable Class ReportForm3
                     gridForm.Show()
                 End If
             Catch
+                Throw
             Finally
                 SplashScreenManager.CloseForm(False)
             End Try
@@ -489,6 +491,7 @@ Public NotInheritable Class ReportForm3
                     detailRow(CallerVerifier.GetString2(-1143849656)) = headerRow(CallerVerifier.GetString2(-1143849518))
                     detailRow(CallerVerifier.GetString2(-1143849234)) = lineRow(CallerVerifier.GetString2(-1143027865))
 
+                    existingValue = 0D
                     Try
                         foundRow = existingTable.Rows.Find(New Object() {headerRow(CallerVerifier.GetString2(-1144101327)), lineRow(CallerVerifier.GetString2(-1144101327))})
                         If foundRow Is Nothing Then
@@ -504,6 +507,9 @@ Public NotInheritable Class ReportForm3
                     detailRow(CallerVerifier.GetString2(-1143849545)) = 0
                     detailRow(CallerVerifier.GetString2(-1143849621)) = 0
 
+                    prefixText = String.Empty
+                    discountText = String.Empty
+                    discountTotal = 0D
                     Try
                         If Not (FormLauncher.FirstRowIndex < 6) Then
                             If existingValue > 0D Then
