@@ -75,6 +75,7 @@ Public Class ReportHelper
                 xTa.ExportToPdf(pdf_docs)
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(My.Resources.str3009 & ex.Message.ToString, 10000)
+                Return False
             End Try
 
             Dim exTrus As String = pdf_docs
@@ -103,35 +104,41 @@ Public Class ReportHelper
                     qr = ""
                     If DataAccess.IsDirty Then
                         Dim rd As System.Data.SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, qr, True)
-                        If rd.HasRows Then
-                            rd.Read()
-                            fullName = rd("slname")
-                            email = AppHelper.ToStringOrEmpty(rd("selected_email"))
-                            managerMail = AppHelper.ToStringOrEmpty(rd("invoice_manager_email"))
+                        Try
+                            If rd.HasRows Then
+                                rd.Read()
+                                fullName = rd("slname")
+                                email = AppHelper.ToStringOrEmpty(rd("selected_email"))
+                                managerMail = AppHelper.ToStringOrEmpty(rd("invoice_manager_email"))
 
-                        Else
-                            SplashScreenManager.CloseForm(False)
+                            Else
+                                SplashScreenManager.CloseForm(False)
 
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(My.Resources.str2810), TranslationModule.Translate(My.Resources.str2815), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        End If
-                        rd.Close()
+                                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(My.Resources.str2810), TranslationModule.Translate(My.Resources.str2815), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            End If
+                        Finally
+                            rd.Close()
+                        End Try
                         rd = Nothing
 
                     Else
                         Dim oleRd As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, qr, True)
+                        Try
 
-                        If oleRd.HasRows Then
+                            If oleRd.HasRows Then
 
-                            oleRd.Read()
-                            fullName = oleRd.Item(My.Resources.str2817)
-                            email = AppHelper.ToStringOrEmpty(oleRd.Item("selected_email"))
-                            managerMail = AppHelper.ToStringOrEmpty(oleRd.Item("invoice_manager_email"))
-                        Else
-                            SplashScreenManager.CloseForm(False)
+                                oleRd.Read()
+                                fullName = oleRd.Item(My.Resources.str2817)
+                                email = AppHelper.ToStringOrEmpty(oleRd.Item("selected_email"))
+                                managerMail = AppHelper.ToStringOrEmpty(oleRd.Item("invoice_manager_email"))
+                            Else
+                                SplashScreenManager.CloseForm(False)
 
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(My.Resources.str2810), TranslationModule.Translate(My.Resources.str2815), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        End If
-                        oleRd.Close()
+                                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(My.Resources.str2810), TranslationModule.Translate(My.Resources.str2815), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            End If
+                        Finally
+                            oleRd.Close()
+                        End Try
                         oleRd = Nothing
                     End If
                     managerMail = InsertSuffixBeforeExtension(email, managerMail)
