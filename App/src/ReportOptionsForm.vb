@@ -177,7 +177,8 @@ Public NotInheritable Class ReportOptionsForm
                 AddOwnedForm(MyReportForm)
                 MyReportForm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Restored in Finally, as in SimpleButton1_Click, so the wait cursor is cleared after
             ' any exception.
