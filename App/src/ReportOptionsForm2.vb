@@ -136,21 +136,21 @@ Public NotInheritable Class ReportOptionsForm2
         Return "" & MainMenuHelper.BuildDisplayText("Date()", "", MainMenuHelper.FeatureOneEnabled, String.Empty) &
             "" & MainMenuHelper.BuildDisplayText("DateAdd(""d"",-1,Date())", "", MainMenuHelper.FeatureSevenEnabled, String.Empty) &
             "" & MainMenuHelper.BuildDisplayText("DateAdd(""yyyy"",-1,Date())", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("DateAdd(""yyyy"",Month(Date())-1,Date())", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureEightEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureSixEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureEightEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureNineEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("DateAdd(""yyyy"",Month(Date())-1,Date())", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
             "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureEightEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureSixEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureEightEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureNineEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureEightEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
             "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureFourEnabled, String.Empty) &
             "" & MainMenuHelper.BuildDisplayText("DateAdd(""ww"",-1,Date())", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("DateAdd(""m"",-1,Date())", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
-            " and fechor in(select fechor from grupos_" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("DateAdd(""m"",-1,Date())", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
+            "" & MainMenuHelper.BuildDisplayText("", "", MainMenuHelper.FeatureThreeEnabled, String.Empty) &
             "(fecha>=" & AppHelper.FormatQuotedDate(Me.FromDateEdit.Text) & " and fecha<=" & AppHelper.FormatQuotedDate(Me.ToDateEdit.Text) & ")" &
             IIf(Me.ItemsCheckedComboBox.EditValue.ToString.Length > 0, " and id in(" & Me.ItemsCheckedComboBox.EditValue.ToString & ")", String.Empty) & "" & ""
     End Function
@@ -192,7 +192,7 @@ Public NotInheritable Class ReportOptionsForm2
                     Catch
                     End Try
                     If Me.PickFilterButton.TabIndex <> 0 Then
-                        report.FilterString = "[id] In(select id from chivatos where " & Me.PickFilterButton.Tag & ")"
+                        report.FilterString = "[id] In(" & DataAccess2.ConcatenateColumn("select id from chivatos where " & Me.PickFilterButton.Tag, ",", False) & ")"
                     End If
                     TranslationModule.TranslateReport(report)
                     ' Display the report
@@ -205,7 +205,7 @@ Public NotInheritable Class ReportOptionsForm2
                 report.Parameters($"fechaDesde").Value = Me.FromDateEdit.EditValue : report.Parameters($"fechaHasta").Value = Me.ToDateEdit.EditValue
                 report.DataSource = ds : report.DataMember = ds.Tables(0).TableName
                 If Me.PickFilterButton.TabIndex <> 0 Then
-                    report.FilterString = "[id] In(select id from chivatos where " & Me.PickFilterButton.Tag & ")"
+                    report.FilterString = "[id] In(" & DataAccess2.ConcatenateColumn("select id from chivatos where " & Me.PickFilterButton.Tag, ",", False) & ")"
                 End If
                 TranslationModule.TranslateReport(report)
                 report.ShowPreview()
@@ -244,8 +244,8 @@ Public NotInheritable Class ReportOptionsForm2
                            Nothing, Nothing)
                 Me.AddOwnedForm(sqlf) : sqlf.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Advertencia"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -268,13 +268,13 @@ Public NotInheritable Class ReportOptionsForm2
                 ' becomes "3,7,12".
                 h = DataAccess.RegistryStore.GetValue(rango, String.Empty).ToString.Replace(";"c, ","c)
             End If
-            Me.ItemsCheckedComboBox.Tag = "id in(Select id from chivatos where " & IIf(h.Length > 0, "id in(" & h & ") and mostrar_ordenador=True", String.Empty) & ")"
+            Me.ItemsCheckedComboBox.Tag = "id in(Select id from chivatos where " & IIf(h.Length > 0, "id in(" & h & ") and mostrar_ordenador=True", "mostrar_ordenador=True") & ")"
             'Llenamos el combo de chivatos
             Call GridHelper.BindCheckedComboBoxToQuery(Me.ItemsCheckedComboBox, CStr(Me.ItemsCheckedComboBox.Tag), "id", "marca")
             ' BaseUrl is set just before the call that reads it and is overwritten again further
             ' down. ViewButton_Click later replaces it with the report query.
             DataAccess.BaseUrl = "$USUARIO_CONTROL"
-            Me.ItemsCheckedComboBox.EditValue = DataAccess2.ConcatenateColumn(DataAccess.BaseUrl, " and fechor in(select fechor from grupos_", False) : Me.ItemsCheckedComboBox.RefreshEditValue()
+            Me.ItemsCheckedComboBox.EditValue = DataAccess2.ConcatenateColumn(DataAccess.BaseUrl, ",", False) : Me.ItemsCheckedComboBox.RefreshEditValue()
             Me.FromDateEdit.EditValue = DataAccess2.ExecuteScalarObject("06/01/2019")
             Me.ToDateEdit.EditValue = DataAccess2.ExecuteScalarObject("30/07/2020")
             Me.ReportTypeComboBox.EditValue = TranslationModule.Translate("Hoy")
