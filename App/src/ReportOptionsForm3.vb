@@ -41,7 +41,8 @@ Public NotInheritable Class ReportOptionsForm3
                 GroupControl5.Visible = False
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
@@ -77,6 +78,8 @@ Public NotInheritable Class ReportOptionsForm3
                 TranslationModule.TranslateReport(report)
                 report.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
+            ' The user has already been informed; no report is produced.
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -105,7 +108,7 @@ Public NotInheritable Class ReportOptionsForm3
             secondCondition = GetStatusCondition(cbxModtager2)
             If secondCondition.Length > 0 And firstCondition.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim filter As String = String.Empty
             If firstCondition.Length > 0 Then
@@ -115,7 +118,7 @@ Public NotInheritable Class ReportOptionsForm3
             End If
             If secondCondition.Length > 0 Then filter += CallerVerifier.GetString2(-1144066343) & secondCondition & IIf(chkUdlignModtagerinfo.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             Return filter
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -155,7 +158,10 @@ Public NotInheritable Class ReportOptionsForm3
                 Me.AddOwnedForm(listForm)
                 listForm.Show()
             End If
-        Catch
+        Catch ex As OperationCanceledException
+            ' The user has already been informed; no list is opened.
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -172,9 +178,10 @@ Public NotInheritable Class ReportOptionsForm3
     End Sub
 
     Private Sub SimpleButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
-        Dim selector As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, SimpleButton3, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
-        Me.AddOwnedForm(selector)
-        selector.ShowDialog()
+        Using selector As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, SimpleButton3, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
+            Me.AddOwnedForm(selector)
+            selector.ShowDialog()
+        End Using
     End Sub
 
     Private Sub SimpleButton4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
