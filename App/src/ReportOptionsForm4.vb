@@ -146,9 +146,15 @@ Public NotInheritable Class ReportOptionsForm4
         ' The master query is its base text. The picker's Tag is added only when the TabIndex flag
         ' is not 0, followed by SearchCriteria. Copy gives dsRep a table of its own, because a
         ' DataTable can belong to only one DataSet.
-        dsRep.Tables.Add(DataAccess2.FillDataTable(ExportHelper.BuildLabelLine(CStr(CallerVerifier.GetString2(-1144965480) & IIf(PickerButton.TabIndex = 0, String.Empty, CallerVerifier.GetString2(-1144966897) & PickerButton.Tag & CallerVerifier.GetString2(-1144051193))), SearchCriteria()), CallerVerifier.GetString2(-1144109987)).Copy)
+        Try
+            dsRep.Tables.Add(DataAccess2.FillDataTable(ExportHelper.BuildLabelLine(CStr(CallerVerifier.GetString2(-1144965480) & IIf(PickerButton.TabIndex = 0, String.Empty, CallerVerifier.GetString2(-1144966897) & PickerButton.Tag & CallerVerifier.GetString2(-1144051193))), SearchCriteria()), CallerVerifier.GetString2(-1144109987)).Copy)
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            Throw
+        End Try
         ' This is Nothing when the filled table does not carry the name used for the lookup.
         If dsRep.Tables(CallerVerifier.GetString2(-1144109987)) Is Nothing Then
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144965506)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return Nothing
         Else
@@ -387,8 +393,8 @@ Public NotInheritable Class ReportOptionsForm4
                             ' later rows keep their earlier totals.
                             For Each _rowEdit As DataRow In tables.Rows
                                 _rowEdit.BeginEdit()
-                                _rowEdit(CallerVerifier.GetString2(-1144301817)) = _rowEdit(CallerVerifier.GetString2(-1144301633)) + _rowEdit(CallerVerifier.GetString2(-1144301705))
-                                _rowEdit(CallerVerifier.GetString2(-1144301330)) = _rowEdit(CallerVerifier.GetString2(-1144301678)) + _rowEdit(CallerVerifier.GetString2(-1144301778))
+                                _rowEdit(CallerVerifier.GetString2(-1144301817)) = QtyOrZero(_rowEdit(CallerVerifier.GetString2(-1144301633))) + QtyOrZero(_rowEdit(CallerVerifier.GetString2(-1144301705)))
+                                _rowEdit(CallerVerifier.GetString2(-1144301330)) = QtyOrZero(_rowEdit(CallerVerifier.GetString2(-1144301678))) + QtyOrZero(_rowEdit(CallerVerifier.GetString2(-1144301778)))
                                 _rowEdit(CallerVerifier.GetString2(-1144357670)) = _rowEdit(CallerVerifier.GetString2(-1144301817)) - _rowEdit(CallerVerifier.GetString2(-1144301330))
                                 _rowEdit.EndEdit()
                             Next
@@ -418,6 +424,13 @@ Public NotInheritable Class ReportOptionsForm4
         End If
 
     End Function
+    Private Function QtyOrZero(ByVal value As Object) As Decimal
+        If value Is Nothing OrElse IsDBNull(value) Then
+            Return 0D
+        End If
+        Return CDec(value)
+    End Function
+
     ''' <summary>
     ''' Returns an empty string when no sort is chosen, or on any error. Choosing a grouping without
     ''' a sort shows a message and also returns empty.
@@ -538,7 +551,12 @@ Public NotInheritable Class ReportOptionsForm4
         ' buttons cannot run while it is open.
         Dim selector As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, PickerButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
         Me.AddOwnedForm(selector)
-        selector.ShowDialog()
+        Try
+            selector.ShowDialog()
+        Finally
+            Me.RemoveOwnedForm(selector)
+            selector.Dispose()
+        End Try
     End Sub
 
     Private Sub _ClickBrowseReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
