@@ -59,6 +59,7 @@ Public NotInheritable Class ReportOptionsForm5
                 SearchGroup.Visible = False
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -101,6 +102,7 @@ Public NotInheritable Class ReportOptionsForm5
                 ReportName1.ShowPreview()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -258,6 +260,7 @@ Public NotInheritable Class ReportOptionsForm5
                 stampa.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -279,6 +282,8 @@ Public NotInheritable Class ReportOptionsForm5
         Dim selezionaPagine As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, PageSelector, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty)
         Me.AddOwnedForm(selezionaPagine)
         selezionaPagine.ShowDialog()
+        Me.RemoveOwnedForm(selezionaPagine)
+        selezionaPagine.Dispose()
     End Sub
 
     Private Sub SearchButton_Click(sender As Object, e As EventArgs) Handles SearchButton.Click
