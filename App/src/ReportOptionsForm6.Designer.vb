@@ -145,7 +145,7 @@ Partial Class ReportOptionsForm6
         Me.ThirdFilterCombo.Location = New System.Drawing.Point(97, 85)
         Me.ThirdFilterCombo.Name = "ThirdFilterCombo"
         Me.ThirdFilterCombo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.ThirdFilterCombo.Properties.Items.AddRange(New Object() {"Januari", "Februari", "Maret", "April", "Mei", "Juni", "Juli", "Agustus", "September", "Oktober"})
+        Me.ThirdFilterCombo.Properties.Items.AddRange(New Object() {"Januari", "Februari", "Maret", "April", "Mei", "Juni", "Juli", "Agustus", "September", "Oktober", "November", "Desember"})
         Me.ThirdFilterCombo.Size = New System.Drawing.Size(233, 20)
         Me.ThirdFilterCombo.TabIndex = 106
         '
@@ -171,7 +171,7 @@ Partial Class ReportOptionsForm6
         Me.SecondFilterCombo.Location = New System.Drawing.Point(97, 59)
         Me.SecondFilterCombo.Name = "SecondFilterCombo"
         Me.SecondFilterCombo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.SecondFilterCombo.Properties.Items.AddRange(New Object() {"Januari", "Februari", "Maret", "April", "Mei", "Juni", "Juli", "Agustus", "September", "Oktober"})
+        Me.SecondFilterCombo.Properties.Items.AddRange(New Object() {"Januari", "Februari", "Maret", "April", "Mei", "Juni", "Juli", "Agustus", "September", "Oktober", "November", "Desember"})
         Me.SecondFilterCombo.Size = New System.Drawing.Size(233, 20)
         Me.SecondFilterCombo.TabIndex = 100
         '
@@ -197,7 +197,7 @@ Partial Class ReportOptionsForm6
         Me.FirstFilterCombo.Location = New System.Drawing.Point(97, 33)
         Me.FirstFilterCombo.Name = "FirstFilterCombo"
         Me.FirstFilterCombo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.FirstFilterCombo.Properties.Items.AddRange(New Object() {"Januari", "Februari", "Maret", "April", "Mei", "Juni", "Juli", "Agustus", "September", "Oktober"})
+        Me.FirstFilterCombo.Properties.Items.AddRange(New Object() {"Januari", "Februari", "Maret", "April", "Mei", "Juni", "Juli", "Agustus", "September", "Oktober", "November", "Desember"})
         Me.FirstFilterCombo.Size = New System.Drawing.Size(233, 20)
         Me.FirstFilterCombo.TabIndex = 95
         '
