@@ -75,7 +75,8 @@ Public NotInheritable Class ReportOptionsForm6
                 f.DataSource = au
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(f)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Cursor = Cursors.Arrow
         End Try
@@ -203,7 +204,8 @@ Public NotInheritable Class ReportOptionsForm6
                 Dim frm As New GridForm8(DataAccess.ControlTypeName, TranslationModule.Translate("Cetak Laporan Stok Perlengkapan"), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, lst, Nothing, Nothing)
                 Me.AddOwnedForm(frm) : frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Cursor = Cursors.Arrow
         End Try
