@@ -91,6 +91,7 @@ Public Class ReportOptionsForm7
             End If
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -132,11 +133,11 @@ Public Class ReportOptionsForm7
             Case TranslationModule.Translate("(FD) FRASCOS")
                 Return CallerVerifier.GetString2(-1144316631)
             Case TranslationModule.Translate("(GFA) GARRAFA")
-                Return "(GFA) GARRAFA"
+                Return CallerVerifier.GetString2(-1144317358)
             Case TranslationModule.Translate("(KG) KILOGRAMA")
-                Return "(KG) KILOGRAMA"
+                Return CallerVerifier.GetString2(-1144316990)
             Case TranslationModule.Translate("(L) LITRO")
-                Return "(L) LITRO"
+                Return CallerVerifier.GetString2(-1144317130)
             Case TranslationModule.Translate("(MÇ) MAÇO")
                 Return CallerVerifier.GetString2(-1144316650)
             Case TranslationModule.Translate("(UN) UNIDADE")
@@ -174,7 +175,7 @@ Public Class ReportOptionsForm7
             If aexp.Length > 0 Then
                 ' Checked means exact match (" ="). Unchecked means minimum match (" >="). Without
                 ' a group, no subgroup or unit clause is added either.
-                retorno = " AND Grupo=" & aexp & IIf(ckGrupo.Checked, " =", " >=")
+                retorno = " AND Grupo" & IIf(ckGrupo.Checked, " =", " >=") & aexp
             Else
                 Return String.Empty
             End If
@@ -200,15 +201,16 @@ Public Class ReportOptionsForm7
             DataAccess.ControlTypeName = genSql()
             Dim dialogoComp As New List(Of String)
             dialogoComp.Add("Impressoras")
-            ' When a window with this title is already open it is only activated. It keeps the
+            ' When a window with this name is already open it is only activated. It keeps the
             ' query it was created with, so the newly built SQL is not applied to it.
-            If Not FormLauncher.ActivateOwnedForm(Me, "Impressão de entradas e saidas") Then
+            If Not FormLauncher.ActivateOwnedForm(Me, "GridForm8") Then
                 Dim xForm As New GridForm8(DataAccess.ControlTypeName, TranslationModule.Translate("Titulo"), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, dialogoComp, Nothing, Nothing)
                 ' As an owned form, the grid window closes and minimizes with this form.
                 Me.AddOwnedForm(xForm)
                 xForm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
