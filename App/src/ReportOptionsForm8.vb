@@ -173,6 +173,11 @@ Public NotInheritable Class ReportOptionsForm8
 
             End If
 
+            If (GetFilterSubquery(SecondFilterCombo).Length > 0 And GetFilterSubquery(FirstFilterCombo).Length = 0) Or (GetFilterSubquery(ThirdFilterCombo).Length > 0 And GetFilterSubquery(SecondFilterCombo).Length = 0) Then
+                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+
             Dim dt As New DataTable
             Dim command As String
 
