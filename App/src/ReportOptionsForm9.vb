@@ -61,7 +61,7 @@ Public NotInheritable Class ReportOptionsForm9
             End If
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -195,7 +195,7 @@ Public NotInheritable Class ReportOptionsForm9
             Else
                 Return String.Empty
             End If
-            If secondCode.Length > 0 Then filter += "Href" + secondCode & IIf(SecondCheck.Checked, " ", "")
+            If secondCode.Length > 0 Then filter += " and Href" + secondCode & IIf(SecondCheck.Checked, " ", "")
             Return filter
         Catch ex As Exception
             ' Any error here silently removes the combo filters.
@@ -251,7 +251,7 @@ Public NotInheritable Class ReportOptionsForm9
             End If
 
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Windows.Forms.Cursors.Arrow
         End Try
