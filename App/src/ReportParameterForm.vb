@@ -101,7 +101,7 @@ Public NotInheritable Class ReportParameterForm
 
     Public Sub ApplyStartDateLimit()
         Try
-            Dim dTemp As Object = CDate("31/12/2099")
+            Dim dTemp As Object = #12/31/2099#
             DataAccess.ControlTypeName = "Select min(now_data) as ColValue from TabNeviOrd"
             Dim dPilotato As Object = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
             If Not dPilotato Is DBNull.Value Then
@@ -110,7 +110,7 @@ Public NotInheritable Class ReportParameterForm
                 End If
             End If
 
-            If dTemp = CDate("31/12/2099") Then
+            If dTemp = #12/31/2099# Then
                 StartDateEdit.BackColor = Color.AliceBlue
             Else
                 StartDateEdit.BackColor = Color.Azure
@@ -201,7 +201,7 @@ Public NotInheritable Class ReportParameterForm
                 dt = DataAccess2.FillDataTable(BuildAlternateFilterClause(), "MYFILTRO")
                 Dim listArt As String = DataAccess2.JoinColumnValues(dt, "Preventivo")
                 If listArt.Length > 0 Then
-                    ds.Tables("MYSOURCE").DefaultView.RowFilter = "t_doc.now_idtes in " & listArt
+                    ds.Tables("MYSOURCE").DefaultView.RowFilter = "Preventivo in " & listArt
                 End If
             End If
 
@@ -268,6 +268,7 @@ Public NotInheritable Class ReportParameterForm
         Dim aForm As SelectionForm3 = New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, PickerButton, TranslationModule.Translate("Indicato Intestazione"), Nothing)
         Me.AddOwnedForm(aForm)
         aForm.ShowDialog()
+        aForm.Dispose()
 
     End Sub
 End Class
