@@ -59,7 +59,8 @@ Public Class ReportParametersForm
                 MaxDateEdit.BackColor = Color.Azure
             End If
             Me.MaxDateEdit.EditValue = datA_MIN
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -272,12 +273,10 @@ Public Class ReportParametersForm
             AzCliTemp = AzCliTemp.Replace(TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), CallerVerifier.GetString2(-1144102471))
             AzSchede = AzSchede.Replace(TranslationModule.Translate(CallerVerifier.GetString2(-1144105735)), CallerVerifier.GetString2(-1144102471))
             If (AzCliTemp.Length > 0 Or AzSchede.Length > 0) And AzCliente.Length = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New InvalidOperationException(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
             If AzSchede.Length > 0 And AzCliTemp.Length = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New InvalidOperationException(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
             Dim result As String
 
@@ -295,7 +294,7 @@ Public Class ReportParametersForm
 
 
             Return result
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is InvalidOperationException
             Return String.Empty
         End Try
 
@@ -375,9 +374,10 @@ Public Class ReportParametersForm
     End Sub
 
     Private Sub PagesDialogButton_Click(sender As Object, e As EventArgs) Handles PagesDialogButton.Click
-        Dim lista = New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Me.PagesComboBox, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
-        Me.AddOwnedForm(lista)
-        lista.ShowDialog()
+        Using lista = New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Me.PagesComboBox, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
+            Me.AddOwnedForm(lista)
+            lista.ShowDialog()
+        End Using
     End Sub
     Private Sub BrowseButton_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
         Me.ReportNameEdit.Text = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144148186), Me.ReportNameEdit.Text, False, CallerVerifier.GetString2(-1144129316), String.Empty)
@@ -389,7 +389,9 @@ Public Class ReportParametersForm
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch : End Try
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 #End Region
 
