@@ -191,6 +191,7 @@ Public NotInheritable Class ReportParametersForm2
                 DidoReport.ShowPreview()
                 MainMenuHelper.WriteLog(11, TranslationModule.Translate("Preview report"))
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore imprevisto"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -207,7 +208,7 @@ Public NotInheritable Class ReportParametersForm2
             If IncludeAllCheck.Checked Then
                 _ListLav.Add("MAR")
             End If
-            Return "SELECT * from " & MainMenuHelper.BuildDisplayText("STORICOMESSAGGITB", "", MainMenuHelper.DisplayFlag, String.Empty) & " INNER JOIN ANAGRAFECLIFOTB ON ID_CLIFO = CODICE_CLIFO where OGGETTO LIKE '%" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & "%' AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & CreaStringaSqlBis()
+            Return "SELECT * from " & MainMenuHelper.BuildDisplayText("STORICOMESSAGGITB", "", MainMenuHelper.DisplayFlag, String.Empty) & " INNER JOIN ANAGRAFECLIFOTB ON ID_CLIFO = CODICE_CLIFO where OGGETTO IN (" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & ") AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & CreaStringaSqlBis()
         End If
     End Function
 
@@ -218,7 +219,7 @@ Public NotInheritable Class ReportParametersForm2
         If IncludeAllCheck.Checked Then
             _ListLav.Add("MAR")
         End If
-        Return "Select * from " & MainMenuHelper.BuildDisplayText("STORICOMESSAGGITB", "", MainMenuHelper.DisplayFlag, String.Empty) & " INNER JOIN ANAGRAFECLIFOTB ON ID_CLIFO = CODICE_CLIFO where instr(OGGETTO, '" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & "%' AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & " AND 1 = 1" & CreaStringaSqlTer()
+        Return "Select * from " & MainMenuHelper.BuildDisplayText("STORICOMESSAGGITB", "", MainMenuHelper.DisplayFlag, String.Empty) & " INNER JOIN ANAGRAFECLIFOTB ON ID_CLIFO = CODICE_CLIFO where OGGETTO IN (" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & ") AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & " AND 1 = 1" & CreaStringaSqlTer()
     End Function
 
     Private Function CreaStringaLinkResize() As String
@@ -232,7 +233,7 @@ Public NotInheritable Class ReportParametersForm2
         If Not CompactModeCheck.Checked Then
             DataAccess.ControlTypeName += ", TESTO"
         End If
-        DataAccess.ControlTypeName += " FROM STORICOMESSAGGITB where instr(OGGETTO, '" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & "%' AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & " ORDER BY INSTIMESTAMP" & " DESC"
+        DataAccess.ControlTypeName += " FROM STORICOMESSAGGITB where OGGETTO IN (" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & ") AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & " ORDER BY INSTIMESTAMP" & " DESC"
         Return DataAccess.ControlTypeName
     End Function
 
@@ -250,7 +251,7 @@ Public NotInheritable Class ReportParametersForm2
             If Not CompactModeCheck.Checked Then
                 DataAccess.ControlTypeName += ", TESTO, ALLEGATI"
             End If
-            DataAccess.ControlTypeName += " from STORICOMESSAGGITB where OGGETTO LIKE '%" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & "%' AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & " Order by INSTIMESTAMP" & " Desc"
+            DataAccess.ControlTypeName += " from STORICOMESSAGGITB where OGGETTO IN (" & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(_ListLav))) & ") AND INSTIMESTAMP >= " & AppHelper.FormatQuotedDate(StartDateEdit.Text) & " AND INSTIMESTAMP <= " & AppHelper.FormatQuotedDate(EndDateEdit.Text) & "" & IIf(AdvancedFilterButton.TabIndex = 0, String.Empty, " AND(" & AdvancedFilterButton.Tag & ")") & " " & " Order by INSTIMESTAMP" & " Desc"
             Return DataAccess.ControlTypeName
         End If
     End Function
@@ -268,11 +269,11 @@ Public NotInheritable Class ReportParametersForm2
             ByFonte = ByFonte.Replace(TranslationModule.Translate("dealerPOINT"), "").Replace("'", "''")
             If (ByRegistro.Length > 0 Or ByFonte.Length > 0) And ByBlocchi.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Impostare i filtri nell'ordine indicato"), TranslationModule.Translate("Errore imprevisto"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If ByFonte.Length > 0 And ByRegistro.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Impostare i filtri nell'ordine indicato"), TranslationModule.Translate("Errore imprevisto"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim ByText As String
             If ByBlocchi.Length > 0 Then
@@ -287,7 +288,7 @@ Public NotInheritable Class ReportParametersForm2
                 ByText += " AND DESTINATARIO = '" & ByFonte & IIf(SecondFilterCheck.Checked, "' AND SPEDITO = 1", "'")
             End If
             Return ByText
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -305,11 +306,11 @@ Public NotInheritable Class ReportParametersForm2
             ByFonte = ByFonte.Replace(TranslationModule.Translate("dealerPOINT"), "").Replace("'", "''")
             If (ByRegistro.Length > 0 Or ByFonte.Length > 0) And ByBlocchi.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Impostare i filtri nell'ordine indicato"), TranslationModule.Translate("Errore imprevisto"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If ByFonte.Length > 0 And ByRegistro.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Impostare i filtri nell'ordine indicato"), TranslationModule.Translate("Errore imprevisto"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim ByText As String
             If ByBlocchi.Length > 0 Then
@@ -324,7 +325,7 @@ Public NotInheritable Class ReportParametersForm2
                 ByText += " AND DESTINATARIO = '" & ByFonte & IIf(SecondFilterCheck.Checked, "' AND SPEDITO = 1", "'")
             End If
             Return ByText
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -418,7 +419,8 @@ Public NotInheritable Class ReportParametersForm2
                 Me.AddOwnedForm(Pl)
                 Pl.Show()
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Errore imprevisto"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub TemplateLookUp_EditValueChanged(sender As Object, e As EventArgs) Handles TemplateLookUp.EditValueChanged
