@@ -37,7 +37,7 @@ Public NotInheritable Class ReportParametersForm3
             Dim fArrSql As String = String.Empty
             If DataAccess.RegistryStore.GetValue("USE_ARRAY", False) And DataAccess.RegistryStore.GetValue("INIARRMANDANTCONDITION", String.Empty).ToString.Length > 0 Then fArrSql = DataAccess.RegistryStore.GetValue("INIARRMANDANTCONDITION", String.Empty).ToString.Replace(";"c, ","c)
             ItemsCombo.Tag = "select kd_ma, maName from Kunden_Lieferland " & IIf(fArrSql.Length > 0, " where kd_ma in (" & fArrSql & ") ", String.Empty) & "  order by maName"
-            GridHelper.BindCheckedComboBoxToQuery(ItemsCombo, CStr(ItemsCombo.Tag), "maKey", "maName")
+            GridHelper.BindCheckedComboBoxToQuery(ItemsCombo, CStr(ItemsCombo.Tag), "kd_ma", "maName")
 
             DataAccess.BaseUrl = "SELECT keyAccount AS wert from Benutzer " &
                           " WHERE UserID = " & DataAccess.Yes2 & CallerVerifier.GetString2(-1144100262)
@@ -295,5 +295,6 @@ Public NotInheritable Class ReportParametersForm3
         Dim frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, OpenPickerButton, TranslationModule.Translate("Vorlage öffnen"), Nothing)
         AddOwnedForm(frm)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class
