@@ -75,7 +75,7 @@ Public NotInheritable Class ReportParametersForm4
                 DataAccess.ControlTypeName = "compoIDEdit"
                 filterCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
 
-                FilterButton.Text = String.Format("EvcID | [ {0} ]", TranslationModule.Translate("EvcID"), filterCount)
+                FilterButton.Text = String.Format("{0} | [ {1} ]", TranslationModule.Translate("EvcID"), filterCount)
                 FilterButton.Tag = String.Empty
                 FilterButton.TabIndex = 0
             End If
@@ -294,8 +294,9 @@ Public NotInheritable Class ReportParametersForm4
                 Return String.Empty
             End If
 
-            ' The secondary field is appended only after a primary one exists, joined with "&&".
-            If secondField.Length > 0 Then sortText = sortText + ("&&" + secondField & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659)))
+            ' The secondary field is appended only after a primary one exists, joined with "&&" in
+            ' query text and with a comma for DataView.Sort.
+            If secondField.Length > 0 Then sortText = sortText + (IIf(addPrefix, "&&", ",") & secondField & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659)))
 
             Return sortText
 
@@ -401,6 +402,7 @@ Public NotInheritable Class ReportParametersForm4
             End If
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Cursor = Cursors.Arrow
         End Try
@@ -432,6 +434,7 @@ Public NotInheritable Class ReportParametersForm4
         Dim frm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, FilterButton, TranslationModule.Translate("EvcID"), Nothing)
         AddOwnedForm(frm)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
