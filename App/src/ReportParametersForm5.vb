@@ -229,7 +229,7 @@ Public NotInheritable Class ReportParametersForm5
 
             Return dsq
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
     End Function
 
@@ -280,7 +280,7 @@ Public NotInheritable Class ReportParametersForm5
 
             Return dsq
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
     End Function
 
@@ -522,13 +522,11 @@ Public NotInheritable Class ReportParametersForm5
             thirdOp = GetOperatorText(SecondFilterCombo)
 
             If (secondOp.Length > 0 Or thirdOp.Length > 0) And firstOp.Length = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Perhatian"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New ArgumentException(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
 
             If thirdOp.Length > 0 And secondOp.Length = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Perhatian"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New ArgumentException(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
 
             If firstOp.Length > 0 Then
@@ -541,7 +539,7 @@ Public NotInheritable Class ReportParametersForm5
             If thirdOp.Length > 0 Then result += CallerVerifier.GetString2(-1144066343) & thirdOp & IIf(SecondFilterCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
 
             Return result
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is ArgumentException
             Return String.Empty
         End Try
     End Function
@@ -618,12 +616,14 @@ Public NotInheritable Class ReportParametersForm5
         Dim log As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, ItemSelector, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         AddOwnedForm(log)
         log.ShowDialog()
+        log.Dispose()
     End Sub
 
     Private Sub DownNat(sender As Object, e As EventArgs) Handles CategoryPickerButton.Click
         Dim log As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, RegionSelector, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty)
         AddOwnedForm(log)
         log.ShowDialog()
+        log.Dispose()
     End Sub
 
     Private Sub btCetakRekapFaktur_Click(sender As Object, e As EventArgs) Handles DataReportButton.Click
