@@ -759,6 +759,9 @@ Public NotInheritable Class ReportParametersForm6
             End If
 
             DB = GetAuftragsSpalten()
+            If DB Is Nothing Then
+                Exit Sub
+            End If
 
             If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.ActiveFilter(5)) = CallerVerifier.GetString2(-1144101506) Then
 
