@@ -183,7 +183,9 @@ Public NotInheritable Class ReportParametersForm7
                 TranslationModule.TranslateReport(rep)
                 rep.ShowPreview()
             End If
-        Catch
+        Catch ex As OperationCanceledException
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Cursor = Cursors.Arrow
         End Try
@@ -247,7 +249,7 @@ Public NotInheritable Class ReportParametersForm7
             Lieferdatum_ = GetInclusionOperator(SecondOptionCombo)
             If (Lieferdatum_.Length > 0 And Ladedatum_.Length = 0) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim accu As String
             If Ladedatum_.Length > 0 Then
@@ -259,7 +261,7 @@ Public NotInheritable Class ReportParametersForm7
                 accu += CallerVerifier.GetString2(-1144066343) & Lieferdatum_ & IIf(SecondOptionCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             End If
             Return accu
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -307,7 +309,9 @@ Public NotInheritable Class ReportParametersForm7
                 neu.Show()
             End If
 
-        Catch
+        Catch ex As OperationCanceledException
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Cursor = Cursors.Arrow
         End Try
