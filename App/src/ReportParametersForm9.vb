@@ -247,8 +247,9 @@ Public NotInheritable Class ReportParametersForm9
 
 
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            ' Errors in the preview are swallowed, and the cursor is always restored.
+            ' Errors in the preview are shown to the user, and the cursor is always restored.
             Cursor = Cursors.Arrow
         End Try
     End Sub
@@ -441,6 +442,8 @@ Public NotInheritable Class ReportParametersForm9
         Dim oFolderSelect As PageSelectorForm = New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, PickerButton, TranslationModule.Translate("Cerca per numero spedizione ..."))
         Me.AddOwnedForm(oFolderSelect)
         oFolderSelect.ShowDialog()
+        Me.RemoveOwnedForm(oFolderSelect)
+        oFolderSelect.Dispose()
     End Sub
 
     Private Sub cercaInternamente(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
