@@ -148,7 +148,8 @@ Public Class ReportPreviewForm
                 ValueEdit.Text = CStr(DataAccess.SettingsKey.GetValue("sNumeRegDoc", AppHelper.CombinePathSegments(MainMenuHelper.UserName, "_Formulare\FACTURI")))
 
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
