@@ -91,7 +91,7 @@ Public Class ReportPrintForm
         Else
             ' With the year box unchecked, rows are limited to v_kadr1 of 1 or less.
             Dim AR As String = IIf(printCheck.Checked = False, " AND [v_kadr1] <=1", String.Empty)
-            GetFormula = "SELECT [n_sotr], [f_name], [f_name2], [f_name3], [n_doljn], [v_kadr3], [d_priem], [d_uvol], [d_stoj], [n_stepen], [v_kadr2] , [v_kadr1] FROM [dbo].[Zsotr] WHERE ([v_kadr3] " & parameterLookup.EditValue & " " & AR & ")" & RG(formatCombo) & IIf(toggleCheck.Checked = True, "  ", "")
+            GetFormula = "SELECT [n_sotr], [f_name], [f_name2], [f_name3], [n_doljn], [v_kadr3], [d_priem], [d_uvol], [d_stoj], [n_stepen], [v_kadr2] , [v_kadr1] FROM [dbo].[Zsotr] WHERE ([v_kadr3] = " & parameterLookup.EditValue & " " & AR & ")" & RG(formatCombo) & IIf(toggleCheck.Checked = True, "  ", "")
         End If
     End Function
     ''' <summary>
@@ -138,6 +138,7 @@ Public Class ReportPrintForm
                 gridForm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             Cursor = Cursors.Arrow
         End Try
