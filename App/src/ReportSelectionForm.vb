@@ -33,7 +33,7 @@ Public NotInheritable Class ReportSelectionForm
     End Sub
 
     Private Sub InitializeFilters()
-        ' Any failure stops the remaining steps without a message, leaving later editors at their
+        ' Any failure stops the remaining steps and shows a message, leaving later editors at their
         ' designer values.
         Try
             ' This caption matches the second Case in GetSortColumn, so the listing sorts by that
@@ -63,7 +63,8 @@ Public NotInheritable Class ReportSelectionForm
             Else
                 BottomGroup.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -220,7 +221,8 @@ Public NotInheritable Class ReportSelectionForm
                 Me.AddOwnedForm(gridForm)
                 gridForm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
@@ -245,6 +247,8 @@ Public NotInheritable Class ReportSelectionForm
         Dim selRep As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, ConditionButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
         AddOwnedForm(selRep)
         selRep.ShowDialog()
+        RemoveOwnedForm(selRep)
+        selRep.Dispose()
     End Sub
 
     Private Sub BrowseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
