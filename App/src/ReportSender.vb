@@ -15,8 +15,8 @@ Public NotInheritable Class ReportSender
     ''' </summary>
     Public Shared Function SendReportById(ownerForm As DevExpress.XtraEditors.XtraForm, reportId As Integer, showErrors As Boolean) As Boolean
         Dim modalss As String
-        Dim dtr As SqlDataReader
-        Dim drr As OleDb.OleDbDataReader
+        Dim dtr As SqlDataReader = Nothing
+        Dim drr As OleDb.OleDbDataReader = Nothing
         Dim vle As Boolean
         Try
             vle = False
@@ -173,6 +173,9 @@ Public NotInheritable Class ReportSender
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1143778499) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             Return False
+        Finally
+            If dtr IsNot Nothing Then dtr.Close()
+            If drr IsNot Nothing Then drr.Close()
         End Try
     End Function
 
