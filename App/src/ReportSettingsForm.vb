@@ -87,11 +87,13 @@ Public NotInheritable Class ReportSettingsForm
     End Sub
     ''' <summary>
     ''' SecondFieldEdit receives MIN(importo) and FirstFieldEdit receives MAX(importo), so Second is
-    ''' the lower bound and First the upper bound everywhere below. Errors are swallowed, and the
-    ''' fields keep their previous text.
+    ''' the lower bound and First the upper bound everywhere below. The item list of the previous
+    ''' product is cleared first, and on an error both fields are cleared too.
     ''' </summary>
     Private Sub LoadRange()
         Try
+            ItemsCombo.Properties.Items.Clear()
+            ItemsCombo.EditValue = String.Empty
             If cnCode.Length > 0 Then
                 If DataAccess.IsLocalMode Then
                     DataAccess.BaseUrl = "SELECT MIN(importo) FROM analisi"
@@ -108,7 +110,8 @@ Public NotInheritable Class ReportSettingsForm
                 LoadItems()
             End If
         Catch ex As Exception
-
+            SecondFieldEdit.Text = String.Empty
+            FirstFieldEdit.Text = String.Empty
         End Try
     End Sub
     Private Sub LoadItems()
@@ -148,16 +151,24 @@ Public NotInheritable Class ReportSettingsForm
     Private Function chkkitem() As Boolean
         If ItemsCombo.Properties.Items.Count = rcIndex Then Return True Else Return False
     End Function
+    Private Function codiceFilter() As String
+        Dim codes As New List(Of String)
+        For Each s As String In Convert.ToString(ItemsCombo.EditValue).Split(","c)
+            If s.Trim.Length > 0 Then codes.Add("'" & s.Trim.Replace("'", "''") & "'")
+        Next
+        If codes.Count = 0 Then Return " AND 1 = 0"
+        Return " AND codice IN (" & String.Join(", ", codes) & ")"
+    End Function
     ''' <summary>
     ''' Both branches apply the same filters. Local mode puts orientation and CSV after the range
     ''' and adds no ordering. The other mode sorts by codice. Checked values go into the IN list
-    ''' exactly as EditValue holds them.
+    ''' quoted, and when none is checked no row matches.
     ''' </summary>
     Private Function sqlSelect() As String
         'Seleziona item generale o per linea
         If DataAccess.IsLocalMode Then
             Return "SELECT codice, descrizione, importo FROM analisi WHERE 1 = 1" &
-                     IIf(chkkitem(), String.Empty, " AND codice IN (" & ItemsCombo.EditValue & ")") &
+                     IIf(chkkitem(), String.Empty, codiceFilter()) &
                     " AND importo" &
                     " >= '" &
                     SecondFieldEdit.EditValue.ToString().Replace("'", "''") &
@@ -168,7 +179,7 @@ Public NotInheritable Class ReportSettingsForm
                     IIf(OptionCheck.Checked, " AND csv = 1", " AND csv = 0")
         Else
             Return "SELECT codice, descrizione, importo FROM analisi WHERE 1 = 1" &
-                    IIf(chkkitem(), String.Empty, " AND codice IN (" & ItemsCombo.EditValue & ")") &
+                    IIf(chkkitem(), String.Empty, codiceFilter()) &
                     selorder(ModeCombo) &
                     IIf(OptionCheck.Checked, " AND csv = 1", " AND csv = 0") &
                     " AND importo" &
@@ -229,7 +240,7 @@ Public NotInheritable Class ReportSettingsForm
                 j.Show()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The cursor is restored even when loading fails.
             Me.Cursor = Cursors.Arrow
@@ -282,6 +293,8 @@ Public NotInheritable Class ReportSettingsForm
         If Not (DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Aggiornare i dati selezionati?"), TranslationModule.Translate("Aggiornamento"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes) Then
             Exit Sub
         End If
+        Dim dt As SqlClient.SqlDataReader = Nothing
+        Dim dt1 As OleDb.OleDbDataReader = Nothing
         Try
             ' If no active report settings exist, a second confirmation is required before
             ' continuing.
@@ -292,8 +305,6 @@ Public NotInheritable Class ReportSettingsForm
                 End If
             End If
 
-            Dim dt As SqlClient.SqlDataReader
-            Dim dt1 As OleDb.OleDbDataReader
             'Inizializza la lista delle query gestita dalla progressbar
             Dim ln1 As New List(Of String)
 
@@ -354,7 +365,7 @@ Public NotInheritable Class ReportSettingsForm
             End If
 
             ' The whole list runs in one call with a progress display. A False result only shows a
-            ' message, and exceptions are swallowed.
+            ' message, and exceptions show an alert.
             If DataAccess2.RunScriptsWithProgressAndSql(Me, ln1, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
 
             Else
@@ -362,6 +373,10 @@ Public NotInheritable Class ReportSettingsForm
             End If
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            If dt IsNot Nothing Then dt.Close()
+            If dt1 IsNot Nothing Then dt1.Close()
         End Try
     End Sub
 
