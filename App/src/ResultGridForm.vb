@@ -181,7 +181,8 @@ Public NotInheritable Class ResultGridForm
             GridHelper.ExportGridView(DataGrid, w_view, SearchEditItem.EditValue,
                     False, True)
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         End Try
 
@@ -199,7 +200,7 @@ Public NotInheritable Class ResultGridForm
 
 
     Private Sub IndicatorItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles IndicatorItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
@@ -236,7 +237,8 @@ Public NotInheritable Class ResultGridForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Reload always queries by vKey, replacing any data set passed to the constructor.
             DataAccess2.BindGridFromCode(DataGrid, vKey)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
