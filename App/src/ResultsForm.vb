@@ -116,9 +116,10 @@ Public Class ResultsForm
         Try
             Dim gv0 As GridView = TryCast(Grid.MainView, GridView)
             If gv0 Is Nothing Then Return
-            ' Export errors are swallowed without any message to the user.
+            ' Export errors are shown to the user as a timed alert.
             GridHelper.ExportGridView(Grid, gv0, ComboEditItem.EditValue, False, True)
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub ListView_CustomDrawRowIndicator(sender As Object,
@@ -134,12 +135,12 @@ Public Class ResultsForm
         End If
     End Sub
     Private Sub bbiGridCustomization_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CustomizationItem.ItemClick
-        GridHelper.SetCustomizationVisible(ListView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(ListView, True)
 
     End Sub
     Private Sub bciShowFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Columns(1) is the second column, so the result set needs at least two columns.
-        ListView.ShowFilterEditor(ListView.Columns(1))
+        ' Columns(1) is the second column; a single-column result set uses the first column.
+        ListView.ShowFilterEditor(If(ListView.Columns.Count > 1, ListView.Columns(1), ListView.Columns(0)))
     End Sub
     Private Sub btnClearFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick
         GridHelper.SetColumnsVisibility(ListView, False, False, False)
@@ -168,10 +169,11 @@ Public Class ResultsForm
             ' Focus is restored by row handle, which is a position. If the reload changes the
             ' rows, it can land on a different record.
             ListView.FocusedRowHandle = ff
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' This runs on success and on failure, so the wait form is always closed. Errors
-            ' during the reload are discarded without a message.
+            ' during the reload are shown as a timed alert.
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -201,7 +203,8 @@ Public Class ResultsForm
             If e.KeyCode = Keys.Enter Then
                 ListView_DoubleClick(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
