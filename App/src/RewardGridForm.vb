@@ -98,9 +98,10 @@ Public NotInheritable Class RewardGridForm
                     ' עדכון פריט נוכחי ברשת
                     If DataView.UpdateCurrentRow() Then
                         ' Passes False because the form is closing, so the data is not reloaded.
-                        ' If UpdateCurrentRow fails because the current row is invalid, nothing is
-                        ' saved.
+                        ' If UpdateCurrentRow fails because the current row is invalid, or the save
+                        ' fails, nothing is lost and the form stays open.
                         SaveGrid(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -187,6 +188,7 @@ Public NotInheritable Class RewardGridForm
             If columnLists.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             '-----------------------------------------------------------------------------------------------------------------
             ' רפוזטורייס וטקסטים
@@ -234,9 +236,12 @@ Public NotInheritable Class RewardGridForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             '-----------------------------------------------------------------------------------------------------------------
             ' קישור מקור הנתונים לרשת
+            ' Each call replaces the whole data source with a fresh table. A failed query keeps
+            ' the previous rows and their pending deletions.
+            Dim table As DataTable = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144099859))
+            If table Is Nothing Then Exit Sub
             deletedKeys.Clear()
-            ' Each call replaces the whole data source with a fresh table.
-            DataGrid.DataSource = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144099859))
+            DataGrid.DataSource = table
 
         Catch
         Finally
