@@ -215,8 +215,9 @@ Public Class RowEditorForm2
         GridView1.ShowPrintPreview()
     End Sub
     Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+        Dim nt As GridView = Nothing
+        Dim updating As Boolean = False
         Try
-            Dim nt As GridView = Nothing
             Dim kho As Integer
             Dim userid As Integer
             If Not ServiceRegistry.GetSlot35() Is Nothing Then
@@ -233,6 +234,10 @@ Public Class RowEditorForm2
             ' Zero and negative counts are rejected before anything is moved.
             If (num <= 0) Then
                 XtraMessageBox.Show(TranslationModule.Translate("Nhập sai số dòng muốn xuất"), TranslationModule.Translate("Lỗi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+            If (num > GridView1.DataRowCount) Then
+                XtraMessageBox.Show(TranslationModule.Translate("Số phiếu truyền lớn hơn số phiếu hiện tại. Vui lòng truyền chỉnh lại."), TranslationModule.Translate("Lỗi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             If Not ServiceRegistry.GetSlot35() Is Nothing Then
@@ -252,8 +257,10 @@ Public Class RowEditorForm2
             ' Batches repainting of both grids while rows are added and removed.
             nt.BeginUpdate()
             GridView1.BeginUpdate()
-            ' Works from row handle 0 upward, for num rows.
-            For i = 0 To num - 1
+            updating = True
+            ' Works from row handle num - 1 down to 0, so a deleted row does not shift the rows
+            ' still to be moved.
+            For i = num - 1 To 0 Step -1
                 Try
                     ' Stops the whole run; rows moved before this point stay moved.
                     If GridView1.IsGroupRow(i) = True Then
@@ -298,11 +305,17 @@ Public Class RowEditorForm2
             Next
             nt.EndUpdate()
             GridView1.EndUpdate()
+            updating = False
             'KEt thuc qua trinh wait
             SplashScreenManager.CloseForm(False)
             GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144323975)), num), 5000)
 
         Catch ex As Exception
+            If updating Then
+                nt.EndUpdate()
+                GridView1.EndUpdate()
+            End If
+            If SplashScreenManager.Default IsNot Nothing Then SplashScreenManager.CloseForm(False)
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
@@ -346,17 +359,17 @@ Public Class RowEditorForm2
 
 
                 Dim j As Integer = 0
-                ' Passes False so the handles in list are not shifted by deletions while copies
-                ' are made. j also advances for a ticket that ShowDetail refused.
+                Dim moving As List(Of Integer) = list.GetRange(0, num)
+                moving.Sort()
+                moving.Reverse()
+                ' Passes True and works from the highest handle down, so each deletion leaves the
+                ' handles still to be moved in place and a refused ticket stays here. j also
+                ' advances for a ticket that ShowDetail refused.
                 For i = 1 To num
 
                     'Thuc hien tryn phieu 
-                    ShowDetail(list(j), False)
+                    ShowDetail(moving(j), True)
                     j = j + 1
-                Next
-                'Delete cac phieu vua truyen
-                For i = 0 To j - 1
-                    GridView1.DeleteRow(0)
                 Next
 
                 'Thong bao 
