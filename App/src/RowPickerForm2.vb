@@ -134,7 +134,7 @@ Public Class RowPickerForm2
             GridView.Columns("Column8").Width = 70
             GridView.Columns("FirstDateC").Width = 80
             GridView.Columns("FirstDateC").DisplayFormat.FormatType = FormatType.Custom
-            GridView.Columns("FirstDateC").DisplayFormat.FormatString = "dd/MM/yyyy" & FormLauncher.ColorSchemeIndex.ToString()
+            GridView.Columns("FirstDateC").DisplayFormat.FormatString = "dd/MM/yyyy"
             GridView.Columns("FirstDateC").AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
             GridView.Columns("AdrSHL").Width = 80
             GridView.Columns("FirstDateU").Width = 60
