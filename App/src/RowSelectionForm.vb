@@ -144,7 +144,7 @@ Public NotInheritable Class RowSelectionForm
             If filters IsNot Nothing Then
                 ' Quotes are stripped before splitting, so "'3','7'" and "3,7" both give
                 ' {"3","7"}. Ids are matched as strings against CStr(Id).
-                lista.AddRange(filters.EditValue.ToString().Replace("'", String.Empty).Split(","c))
+                lista.AddRange(Array.ConvertAll(filters.EditValue.ToString().Replace("'", String.Empty).Split(","c), Function(s) s.Trim()))
             End If
             If AggiornaTotale IsNot Nothing Then
                 lista.AddRange(AggiornaTotale.Tag.ToString().Replace("'", String.Empty).Split(","c))
@@ -249,6 +249,7 @@ Public NotInheritable Class RowSelectionForm
 
     Private Sub GridView1_DoubleClick(sender As Object, e As EventArgs) Handles GridView1.DoubleClick
         Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+        If row Is Nothing Then Exit Sub
         FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(row("Id")), GridControl1, String.Empty, Nothing, False, Nothing, GridView1, Nothing, Nothing)
     End Sub
 
