@@ -73,13 +73,18 @@ Public NotInheritable Class RsaDemoForm
         Bytearray = uEncode.GetBytes(DataString)
         ' OAEP padding with a 1024-bit key allows at most 86 bytes (128 - 42), so longer UTF-8
         ' text makes Encrypt throw.
-        EncryptedBytes = RSAOBJ.Encrypt(Bytearray, True)
-        CipherTextMemo.Text = Convert.ToBase64String(EncryptedBytes)
+        Try
+            EncryptedBytes = RSAOBJ.Encrypt(Bytearray, True)
+            CipherTextMemo.Text = Convert.ToBase64String(EncryptedBytes)
+        Catch ex As CryptographicException
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub DecryptButton_Click(sender As Object, e As EventArgs) Handles DecryptButton.Click
         ' This decrypts the bytes kept from the last Encrypt, not the text in the cipher memo;
         ' before any encryption they are Nothing.
+        If EncryptedBytes Is Nothing Then Return
         Bytearray = RSAOBJ.Decrypt(EncryptedBytes, True)
         DecryptedTextMemo.Text = uEncode.GetString(Bytearray)
     End Sub
@@ -154,7 +159,11 @@ Public NotInheritable Class RsaDemoForm
 
     Private Sub VerifyButton_Click(sender As Object, e As EventArgs) Handles VerifyButton.Click
         ' LastCipherText is set only by SignButton.
-        DecryptedTextMemo.Text = ortaverisifreciz(LastCipherText)
+        Try
+            DecryptedTextMemo.Text = ortaverisifreciz(LastCipherText)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub LoadDataButton_Click(sender As Object, e As EventArgs) Handles LoadDataButton.Click
@@ -168,6 +177,7 @@ Public NotInheritable Class RsaDemoForm
             GridHelper.FillComboBoxItems(TableNameBox, qSorgu, True, 12, False)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -179,6 +189,7 @@ Public NotInheritable Class RsaDemoForm
             Me.AddOwnedForm(neyeGonder)
             neyeGonder.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
