@@ -246,6 +246,7 @@ Public NotInheritable Class SalesListReport
         '
         Me.PageInfo.Dpi = 254.0!
         Me.PageInfo.Format = "{0:dd/MM/yyyy}"
+        Me.PageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
         Me.PageInfo.LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 14.47586!)
         Me.PageInfo.Name = "XrPageInfo1"
         Me.PageInfo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
