@@ -365,7 +365,7 @@ Public NotInheritable Class SalesListingReport
         Me.GroupSummaryLabelOne.StylePriority.UseFont = False
         Me.GroupSummaryLabelOne.StylePriority.UseTextAlignment = False
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.GroupSummaryLabelOne.Summary = XrSummary3
         Me.GroupSummaryLabelOne.Text = "XrLabel3"
         Me.GroupSummaryLabelOne.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -387,7 +387,7 @@ Public NotInheritable Class SalesListingReport
         Me.GroupSummaryLabelTwo.StylePriority.UseFont = False
         Me.GroupSummaryLabelTwo.StylePriority.UseTextAlignment = False
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.GroupSummaryLabelTwo.Summary = XrSummary4
         Me.GroupSummaryLabelTwo.Text = "xrLabel5"
         Me.GroupSummaryLabelTwo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -398,7 +398,7 @@ Public NotInheritable Class SalesListingReport
         Me.ReportDateLabel.BackColor = System.Drawing.Color.LightGray
         Me.ReportDateLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
         Me.ReportDateLabel.Dpi = 254.0!
-        Me.ReportDateLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Weight]")})
+        Me.ReportDateLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[ExpiredTabung]")})
         Me.ReportDateLabel.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.ReportDateLabel.LocationFloat = New DevExpress.Utils.PointFloat(2177.226!, 44.97925!)
         Me.ReportDateLabel.Name = "XrLabel7"
@@ -409,7 +409,7 @@ Public NotInheritable Class SalesListingReport
         Me.ReportDateLabel.StylePriority.UseFont = False
         Me.ReportDateLabel.StylePriority.UseTextAlignment = False
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportDateLabel.Summary = XrSummary5
         Me.ReportDateLabel.Text = "XrLabel7"
         Me.ReportDateLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -420,7 +420,7 @@ Public NotInheritable Class SalesListingReport
         Me.ReportFooterLabel.BackColor = System.Drawing.Color.LightGray
         Me.ReportFooterLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
         Me.ReportFooterLabel.Dpi = 254.0!
-        Me.ReportFooterLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Pelanggan]")})
+        Me.ReportFooterLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Weight]")})
         Me.ReportFooterLabel.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.ReportFooterLabel.LocationFloat = New DevExpress.Utils.PointFloat(2606.784!, 44.97925!)
         Me.ReportFooterLabel.Name = "XrLabel11"
@@ -431,7 +431,7 @@ Public NotInheritable Class SalesListingReport
         Me.ReportFooterLabel.StylePriority.UseFont = False
         Me.ReportFooterLabel.StylePriority.UseTextAlignment = False
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportFooterLabel.Summary = XrSummary6
         Me.ReportFooterLabel.Text = "XrLabel11"
         Me.ReportFooterLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -453,7 +453,7 @@ Public NotInheritable Class SalesListingReport
         Me.ReportSubtitleLabel.BackColor = System.Drawing.Color.LightGray
         Me.ReportSubtitleLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
         Me.ReportSubtitleLabel.Dpi = 254.0!
-        Me.ReportSubtitleLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[ExpiredTabung]")})
+        Me.ReportSubtitleLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[JumlahTabung]")})
         Me.ReportSubtitleLabel.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.ReportSubtitleLabel.LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 44.97925!)
         Me.ReportSubtitleLabel.Name = "XrLabel2a"
@@ -464,7 +464,7 @@ Public NotInheritable Class SalesListingReport
         Me.ReportSubtitleLabel.StylePriority.UseFont = False
         Me.ReportSubtitleLabel.StylePriority.UseTextAlignment = False
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportSubtitleLabel.Summary = XrSummary7
         Me.ReportSubtitleLabel.Text = "XrLabel2a"
         Me.ReportSubtitleLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -707,7 +707,7 @@ Public NotInheritable Class SalesListingReport
         Me.GroupFooterLabelOne.BackColor = System.Drawing.Color.LightGray
         Me.GroupFooterLabelOne.Borders = DevExpress.XtraPrinting.BorderSide.All
         Me.GroupFooterLabelOne.Dpi = 254.0!
-        Me.GroupFooterLabelOne.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Weight]")})
+        Me.GroupFooterLabelOne.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[ExpiredTabung]")})
         Me.GroupFooterLabelOne.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.GroupFooterLabelOne.LocationFloat = New DevExpress.Utils.PointFloat(2177.226!, 25.00001!)
         Me.GroupFooterLabelOne.Name = "XrLabel22"
@@ -780,7 +780,7 @@ Public NotInheritable Class SalesListingReport
         Me.GroupFooterLabelFour.BackColor = System.Drawing.Color.LightGray
         Me.GroupFooterLabelFour.Borders = DevExpress.XtraPrinting.BorderSide.All
         Me.GroupFooterLabelFour.Dpi = 254.0!
-        Me.GroupFooterLabelFour.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Pelanggan]")})
+        Me.GroupFooterLabelFour.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Weight]")})
         Me.GroupFooterLabelFour.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.GroupFooterLabelFour.LocationFloat = New DevExpress.Utils.PointFloat(2606.784!, 25.00001!)
         Me.GroupFooterLabelFour.Name = "XrLabel16"
@@ -802,7 +802,7 @@ Public NotInheritable Class SalesListingReport
         Me.GroupFooterLabelFive.BackColor = System.Drawing.Color.LightGray
         Me.GroupFooterLabelFive.Borders = DevExpress.XtraPrinting.BorderSide.All
         Me.GroupFooterLabelFive.Dpi = 254.0!
-        Me.GroupFooterLabelFive.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[ExpiredTabung]")})
+        Me.GroupFooterLabelFive.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[JumlahTabung]")})
         Me.GroupFooterLabelFive.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.GroupFooterLabelFive.LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 25.00001!)
         Me.GroupFooterLabelFive.Name = "XrLabel14"
