@@ -183,12 +183,12 @@ Public NotInheritable Class ReportFilterForm20
                         'Disabilito detail quantita
                         Dim detlBandColorDetlQty As New DetailBand
                         detlBandColorDetlQty = rp.Report.Bands.GetBandByType(GetType(DetailBand))
-                        detlBandColorDetlQty.Visible = False
+                        If detlBandColorDetlQty IsNot Nothing Then detlBandColorDetlQty.Visible = False
 
                         'Disabilito Header
                         Dim detlBandColorHQty As New GroupHeaderBand
                         detlBandColorHQty = rp.Report.Bands(BandKind.GroupHeader)
-                        detlBandColorHQty.Visible = False
+                        If detlBandColorHQty IsNot Nothing Then detlBandColorHQty.Visible = False
                     End If
 
                     TranslationModule.TranslateReport(rp)
