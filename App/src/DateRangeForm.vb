@@ -234,14 +234,14 @@ Public NotInheritable Class DateRangeForm
                     rpt0.DataMember = dss.Tables(0).TableName
 
                     ' Hiding the detail band and the group header leaves a summary-only report.
-                    ' The layout must contain both bands.
+                    ' A band the layout lacks is skipped.
                     If ShowDetailCheck.Checked = False Then
                         Dim dtb As New DetailBand
                         dtb = rpt0.Report.Bands.GetBandByType(GetType(DetailBand))
-                        dtb.Visible = False
+                        If dtb IsNot Nothing Then dtb.Visible = False
                         Dim CatGroupHd As New GroupHeaderBand
                         CatGroupHd = rpt0.Report.Bands.Item(BandKind.GroupHeader)
-                        CatGroupHd.Visible = False
+                        If CatGroupHd IsNot Nothing Then CatGroupHd.Visible = False
                     End If
 
                     ' Translation must come before ShowPreview so that the preview shows
