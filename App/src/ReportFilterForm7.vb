@@ -240,12 +240,10 @@ Public NotInheritable Class ReportFilterForm7
             secondField = GetSortField(CategoryCombo)
             thirdField = GetSortField(ChannelCombo)
             If (secondField.Length > 0 Or thirdField.Length > 0) And firstField.Length = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Please select the sort fields in order."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate("Please select the sort fields in order."))
             End If
             If thirdField.Length > 0 And secondField.Length = 0 Then
-                XtraMessageBox.Show(TranslationModule.Translate("Please select the sort fields in order."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate("Please select the sort fields in order."))
             End If
             If firstField.Length > 0 Then
                 script = CStr(" ORDER BY " & firstField & IIf(ShowCategoriesCheck.Checked, " DESC", " ASC"))
@@ -256,7 +254,7 @@ Public NotInheritable Class ReportFilterForm7
             If thirdField.Length > 0 Then script = CStr(script + (", " & thirdField & IIf(ShowRegionsCheck.Checked, " DESC", " ASC")))
             Return script
         Catch
-            Return String.Empty
+            Throw
         End Try
     End Function
 
