@@ -360,6 +360,7 @@ Public NotInheritable Class DateRangeReportForm4
                 rapStruk.ShowPreview()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
@@ -538,8 +539,8 @@ Public NotInheritable Class DateRangeReportForm4
 
     ''' <summary>
     ''' Levels come from the second tab, top combo first. Level 2 needs level 1, and level 3 needs
-    ''' level 2. A gap shows a message and returns empty, so the query runs unsorted. Any exception
-    ''' also gives an empty sort.
+    ''' level 2. A gap shows a message and cancels the run. Any other exception gives an empty
+    ''' sort.
     ''' </summary>
     Private Function BuildDetailSort() As String
         Try
@@ -554,11 +555,11 @@ Public NotInheritable Class DateRangeReportForm4
 
             If (sort2.Length > 0 Or sort3.Length > 0) And sort1.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Info"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If sort3.Length > 0 And sort2.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Info"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             ' Each present level adds its column with an ascending or descending suffix from its
@@ -572,6 +573,8 @@ Public NotInheritable Class DateRangeReportForm4
             If sort3.Length > 0 Then strsort = strsort + (CallerVerifier.GetString2(-1144066343) + sort3 & IIf(SecondTabCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659)))
 
             Return strsort
+        Catch ex As OperationCanceledException
+            Throw
         Catch ex As Exception
             Return String.Empty
         End Try
@@ -593,11 +596,11 @@ Public NotInheritable Class DateRangeReportForm4
 
             If (sort2.Length > 0 Or sort3.Length > 0) And sort1.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Info"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If sort3.Length > 0 And sort2.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Info"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If sort1.Length > 0 Then
@@ -609,6 +612,8 @@ Public NotInheritable Class DateRangeReportForm4
             If sort3.Length > 0 Then strsort = strsort + (CallerVerifier.GetString2(-1144066343) + sort3 & IIf(FirstTabCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659)))
 
             Return strsort
+        Catch ex As OperationCanceledException
+            Throw
         Catch ex As Exception
             Return String.Empty
         End Try
