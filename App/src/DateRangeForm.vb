@@ -408,9 +408,8 @@ Public NotInheritable Class DateRangeForm
 
     ''' <summary>
     ''' The three combos form a chain: supplier or product needs a customer value, and product also
-    ''' needs a supplier value. On a broken chain the error is shown and an empty string is
-    ''' returned, so the query still runs, just without any combo filter. Any exception also yields
-    ''' an empty string.
+    ''' needs a supplier value. A broken chain, like any exception, is passed on to the caller, which
+    ''' shows the error and runs no query.
     ''' </summary>
     Private Function BuildComboFilter() As String
         Try
@@ -424,11 +423,9 @@ Public NotInheritable Class DateRangeForm
             xArang = GetComboFilterValue(SupplierCombo)
             xQueryKandal = GetComboFilterValue(ProductCombo)
             If (xArang.Length > 0 Or xQueryKandal.Length > 0) And (xJanamit.Length = 0) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             ElseIf (xQueryKandal.Length > 0 And xArang.Length = 0) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
             End If
 
             Dim xResult As String
@@ -447,7 +444,7 @@ Public NotInheritable Class DateRangeForm
             End If
             Return xResult
         Catch
-            Return String.Empty
+            Throw
         End Try
     End Function
     ''' <summary>
