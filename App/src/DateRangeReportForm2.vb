@@ -303,6 +303,7 @@ Public NotInheritable Class DateRangeReportForm2
                 End If
 
 
+            Catch pn As OperationCanceledException
             Catch pn As Exception
                 GridHelper.ShowTimedAlert(pn.Message.ToString, 10000)
             Finally
@@ -406,6 +407,8 @@ Public NotInheritable Class DateRangeReportForm2
 
                 _dbs = DataAccess2.AddRelation(_dbs, _dbs.Tables("TBL"), _dbs.Tables("Location"), CallerVerifier.GetString2(-1144456678), CallerVerifier.GetString2(-1144456678), True, CallerVerifier.GetString2(-1144054754))
 
+            Catch ex As OperationCanceledException
+                Throw
             Catch ex As Exception
             End Try
 
@@ -548,11 +551,11 @@ Public NotInheritable Class DateRangeReportForm2
             thirdKey = GetAreaKey(TertiaryFilterBox)
             If (secondKey.Length > 0 Or thirdKey.Length > 0) And mainKey.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If thirdKey.Length > 0 And secondKey.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If mainKey.Length > 0 Then
                 condition = CallerVerifier.GetString2(-1144148638) & mainKey & IIf(FirstFilterCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
@@ -562,6 +565,8 @@ Public NotInheritable Class DateRangeReportForm2
             If secondKey.Length > 0 Then condition = condition + (CallerVerifier.GetString2(-1144066343) & secondKey & IIf(SecondFilterCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659)))
             If thirdKey.Length > 0 Then condition = condition + (CallerVerifier.GetString2(-1144066343) & thirdKey & IIf(ThirdFilterCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659)))
             Return condition
+        Catch ex As OperationCanceledException
+            Throw
         Catch ex As Exception
             Return String.Empty
         End Try
