@@ -73,7 +73,7 @@ Public NotInheritable Class ReferenceDataForm
             FindPanelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         End If
         '----------------------------------------------
-        If groupShow = True Then
+        If autoFilterShow = True Then
             AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         Else
             AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -103,6 +103,7 @@ Public NotInheritable Class ReferenceDataForm
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, _deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -153,6 +154,8 @@ Public NotInheritable Class ReferenceDataForm
             editMemo.DisplayFormat.FormatString = "n" & FormLauncher.ColorSchemeIndex.ToString()
             '----------------------------------------------------------------------------------------------------------
             editMemo.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
+            DataView.Columns.Add(editMemo)
+            editMemo.Visible = True
         Catch
         End Try
     End Sub
@@ -251,6 +254,7 @@ Public NotInheritable Class ReferenceDataForm
             If _columnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144250686), _columnLayout)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144853677), CallerVerifier.GetString2(-1144212439), _columnLayout)
