@@ -307,4 +307,21 @@ Public Class FormJobsTests
             Assert.Equal("Colors", form.GridView.GetRowCellValue(0, "cp_206"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ReportFilterForm14ResetListsTheDocumentsWhenNoStoredListIsSet()
+        ' With no stored document list (the default), the reset fills the document selector with
+        ' every document, ordered by name.
+        Run("CREATE TABLE DOC (DOC_NO INTEGER, DOC_NAME TEXT)",
+            "INSERT INTO DOC VALUES (2, 'Receipt')",
+            "INSERT INTO DOC VALUES (1, 'Invoice')")
+        Using form As New ReportFilterForm14()
+            AnsweringMessageBoxes(Sub()
+                                      Open(form)
+                                      form.ResetButton.PerformClick()
+                                  End Sub)
+            Dim documents = CType(form.RegionCheckedCombo.Properties.DataSource, DataTable)
+            Assert.Equal({"Invoice", "Receipt"}, documents.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("DOC_NAME"))).ToArray())
+        End Using
+    End Sub
 End Class
