@@ -595,6 +595,7 @@ Partial Public Class DateRangeFilterForm3
                                                     ' total after the loop.
                                                     itemTotal += Math.Round(itemRow(CallerVerifier.GetString2(-1144010669)), 2, MidpointRounding.AwayFromZero)
 
+                                                    If detailLines.Length > 0 Then detailLines += CallerVerifier.GetString2(-1144108132)
                                                     detailLines += lineNo.ToString.PadLeft(3, "0"c) + FieldSeparator +
                                                           TextUtil.PadField(itemRow(CallerVerifier.GetString2(-1143702776)).ToString, 14, True) + FieldSeparator +
                                                           Format(recordRow(CallerVerifier.GetString2(-1144099425)), CallerVerifier.GetString2(-1143703363)).ToString.PadRight(8, " "c) + FieldSeparator
@@ -923,7 +924,7 @@ Partial Public Class DateRangeFilterForm3
                                                 lineText += TextUtil.PadField(row(CallerVerifier.GetString2(-1143701603)).ToString, 2, True) + FieldSeparator +
                                                        TextUtil.PadField(row(CallerVerifier.GetString2(-1143701741)), 20, True) + New String(" ", 20) + FieldSeparator
 
-                                                If row(CallerVerifier.GetString2(-1143703542)) = -1 Then
+                                                If row(CallerVerifier.GetString2(-1143701758)) = -1 Then
                                                     sign = 0
                                                 Else
                                                     sign = 1
@@ -1023,6 +1024,7 @@ Partial Public Class DateRangeFilterForm3
 
                                                     recordTotal += Math.Round(itemRow(CallerVerifier.GetString2(-1144010669)), 2, MidpointRounding.AwayFromZero)
 
+                                                    If lineText.Length > 0 Then lineText += CallerVerifier.GetString2(-1144108132)
                                                     lineText += lineNo.ToString.PadLeft(2, "0"c) + FieldSeparator +
                                                           TextUtil.PadField(itemRow(CallerVerifier.GetString2(-1143702776)).ToString, 19, True) + FieldSeparator +
                                                           Format(recordRow(CallerVerifier.GetString2(-1144099425)), CallerVerifier.GetString2(-1143703363)).ToString.PadRight(8, " "c) + FieldSeparator
@@ -1130,25 +1132,32 @@ Partial Public Class DateRangeFilterForm3
                 textedit2.Text = ErrorLog
             Catch ex As Exception
                 ' The error is shown for 10 seconds, and the messages gathered so far are shown
-                ' before the streams are flushed and closed.
+                ' before the streams still open are flushed and closed.
                 GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                 textedit2.Text = ErrorLog
-                sw1.Flush()
-                fs1.Flush()
-                fs1.Close()
+                If fs1.CanWrite Then
+                    sw1.Flush()
+                    fs1.Flush()
+                    fs1.Close()
+                End If
 
+                If fs101.CanWrite Then
+                    sw101.Flush()
+                    fs101.Flush()
+                    fs101.Close()
+                End If
 
-                sw101.Flush()
-                fs101.Flush()
-                fs101.Close()
+                If fs2.CanWrite Then
+                    sw2.Flush()
+                    fs2.Flush()
+                    fs2.Close()
+                End If
 
-                sw2.Flush()
-                fs2.Flush()
-                fs2.Close()
-
-                sw5.Flush()
-                fs5.Flush()
-                fs5.Close()
+                If fs5.CanWrite Then
+                    sw5.Flush()
+                    fs5.Flush()
+                    fs5.Close()
+                End If
 
             Finally
 
