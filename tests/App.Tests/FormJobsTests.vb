@@ -324,4 +324,22 @@ Public Class FormJobsTests
             Assert.Equal({"Invoice", "Receipt"}, documents.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("DOC_NAME"))).ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ReportParameterFormStartsAtTheFirstOrderDateUnderAMonthFirstCulture()
+        Run("CREATE TABLE TabNeviOrd (now_idtes INTEGER, now_data DATETIME)",
+            "INSERT INTO TabNeviOrd VALUES (1, '2024-03-05 00:00:00')",
+            "INSERT INTO TabNeviOrd VALUES (2, '2024-07-19 00:00:00')")
+        Dim savedCulture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Using form As New ReportParameterForm()
+                AnsweringMessageBoxes(Sub() Open(form))
+                Assert.Equal(New Date(2024, 3, 5), form.StartDateEdit.EditValue)
+                Assert.Equal(New Date(2024, 7, 19), form.EndDateEdit.EditValue)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = savedCulture
+        End Try
+    End Sub
 End Class
