@@ -79,9 +79,8 @@ Public NotInheritable Class ReportParametersForm9
     ''' </summary>
     Public Sub SetDefaultStartDate()
         Try
-            ' CDate reads this text as day/month/year, so it relies on a day-first current
-            ' culture. If conversion fails, the empty Catch leaves the editor unchanged.
-            Dim dataMin As Object = CDate("31/12/2999")
+            ' If a query fails, the empty Catch leaves the editor unchanged.
+            Dim dataMin As Object = #12/31/2999#
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144841764)
             Dim dataLetta As Object = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
@@ -103,7 +102,7 @@ Public NotInheritable Class ReportParametersForm9
 
             ' AliceBlue marks that no query returned a date, while the sentinel is still shown.
             ' Azure marks a date read from the database.
-            If dataMin = CDate("31/12/2999") Then
+            If dataMin = #12/31/2999# Then
                 Me.StartDateEdit.BackColor = Color.AliceBlue
             Else
                 Me.StartDateEdit.BackColor = Color.Azure
