@@ -64,7 +64,7 @@ Public NotInheritable Class ReportFilterForm13
             Dim limitDate As Object
             Dim result As Object
             ' 2050-12-31 is kept when the table is empty or every date is later.
-            limitDate = CDate("31/12/2050")
+            limitDate = #12/31/2050#
             '******************************
             'prendo i tempi del risultato solo
             DataAccess.BaseUrl = "Select max(data_m) from liquidazione_magazzino"
@@ -74,7 +74,7 @@ Public NotInheritable Class ReportFilterForm13
                     limitDate = result
                 End If
             End If
-            If limitDate = CDate("31/12/2050") Then
+            If limitDate = #12/31/2050# Then
                 StartDate.BackColor = Color.AliceBlue
             Else
                 StartDate.BackColor = Color.Azure
