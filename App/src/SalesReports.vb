@@ -422,7 +422,7 @@ Public NotInheritable Class SalesReports
             tre = GetLastEventDate(idBil, dataDa, dataA)
             ts = GetOpeningDate(idBil, dataDa, dataA)
             tselle = GetClosingDate(idBil, dataDa, dataA)
-            tmax = CDate("25/12/2999")
+            tmax = #12/25/2999#
             If tres IsNot DBNull.Value Then
                 If tmax < tres Then
                     tmax = tres
@@ -553,7 +553,7 @@ Public NotInheritable Class SalesReports
             tre = GetCycleMidDate(idBil, dataDa, dataA)
             ts = GetCycleReviewDate(idBil, dataDa, dataA)
             tselle = GetCycleAuditDate(idBil, dataDa, dataA)
-            tmax = CDate("25/12/2999")
+            tmax = #12/25/2999#
             If tres IsNot DBNull.Value Then
                 If tmax < tres Then
                     tmax = tres
@@ -660,7 +660,7 @@ Public NotInheritable Class SalesReports
 
             Dim tp1 As Object
 
-            tp1 = CDate("25/12/2999")
+            tp1 = #12/25/2999#
             DataAccess.ControlTypeName = "SELECT max(data) FROM appoggiorevisione where anno=" & idBilancioRev.ToString & " and BILANCO=" & idBilancioRev.ToString & CallerVerifier.GetString2(-1141975320)
 
 
