@@ -75,6 +75,7 @@ Public NotInheritable Class ReportOptionsForm6
                 f.DataSource = au
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(f)
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -119,9 +120,9 @@ Public NotInheritable Class ReportOptionsForm6
 
     ''' <summary>
     ''' The periods must be filled in order: the second or third needs the first, and the third
-    ''' needs the second. On a rule break or an error a message may show and the period text is
-    ''' empty. Example: first Januari cleared, second Maret kept gives "Selama bulan : bha dan
-    ''' dikosongkan dan Sampai dengan : bge dan tidak dikosongkan".
+    ''' needs the second. On a rule break a message shows and the preview or grid is not opened;
+    ''' on an error the period text is empty. Example: first Januari cleared, second Maret kept
+    ''' gives "Selama bulan : bha dan dikosongkan dan Sampai dengan : bge dan tidak dikosongkan".
     ''' </summary>
     Private Function BuildPeriodDescription() As String
         Try
@@ -133,10 +134,10 @@ Public NotInheritable Class ReportOptionsForm6
             januari = GetPeriodCode(ThirdFilterCombo)
             If (faktur.Length > 0 Or januari.Length > 0) And awal.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Pilih dulu Awal Bulan"), TranslationModule.Translate("ATTENTION"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             ElseIf januari.Length > 0 And faktur.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Pilih dulu Awal Bulan"), TranslationModule.Translate("ATTENTION"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             Else
                 Dim op As String
                 If awal.Length > 0 Then
@@ -153,7 +154,7 @@ Public NotInheritable Class ReportOptionsForm6
                 End If
                 Return op
             End If
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -204,6 +205,7 @@ Public NotInheritable Class ReportOptionsForm6
                 Dim frm As New GridForm8(DataAccess.ControlTypeName, TranslationModule.Translate("Cetak Laporan Stok Perlengkapan"), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, lst, Nothing, Nothing)
                 Me.AddOwnedForm(frm) : frm.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
