@@ -90,6 +90,7 @@ Public Class ReportOptionsForm7
                 MainMenuHelper.WriteLog(11, TranslationModule.Translate("Visualizar PDF"))
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -161,14 +162,13 @@ Public Class ReportOptionsForm7
             xSubGrupoA = Xlcab(cbSubGrupoA)
             xUnidade = Xlcab(cbUnidade)
             ' Levels are hierarchical. Subgroup or unit needs a group, and unit also needs a
-            ' subgroup. On a violation the message is shown and the query runs with no filter at
-            ' all.
+            ' subgroup. On a violation the message is shown and the query is not run.
             If (xSubGrupoA.Length > 0 Or xUnidade.Length > 0) And aexp.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Foi selecionado o código do cliente e descrição não, ou o inverso!"), TranslationModule.Translate("Atenção!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             ElseIf xUnidade.Length > 0 And xSubGrupoA.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Foi selecionado o código do cliente e descrição não, ou o inverso!"), TranslationModule.Translate("Atenção!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             Dim retorno As String
@@ -183,7 +183,7 @@ Public Class ReportOptionsForm7
             If xUnidade.Length > 0 Then retorno += CallerVerifier.GetString2(-1144066343) & xUnidade & IIf(ckUnidade.Checked, " =", " >=")
             Return retorno
 
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -209,6 +209,7 @@ Public Class ReportOptionsForm7
                 Me.AddOwnedForm(xForm)
                 xForm.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
