@@ -121,6 +121,7 @@ Public NotInheritable Class ReportOptionsForm9
                 rpt.ShowPreview()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -183,11 +184,11 @@ Public NotInheritable Class ReportOptionsForm9
             Dim secondCode As String = String.Empty
             firstCode = GetComboCode(FirstCombo)
             secondCode = GetComboCode(SecondCombo)
-            ' The second code is only valid with a first. Otherwise both combo filters are dropped
-            ' and the query still runs.
+            ' The second code is only valid with a first. Otherwise the message is shown and the
+            ' query is not run.
             If secondCode.Length > 0 And firstCode.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Selezionare prima il reparto."), TranslationModule.Translate("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim filter As String
             If firstCode.Length > 0 Then
@@ -197,7 +198,7 @@ Public NotInheritable Class ReportOptionsForm9
             End If
             If secondCode.Length > 0 Then filter += " and Href" + secondCode & IIf(SecondCheck.Checked, " ", "")
             Return filter
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             ' Any error here silently removes the combo filters.
             Return String.Empty
         End Try
@@ -250,6 +251,7 @@ Public NotInheritable Class ReportOptionsForm9
                 Query.Show()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("Error!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
