@@ -19,10 +19,12 @@ Public Class RowEditorForm
         m_EditControl = EditControl
         ' "-1" means no row is focused after load.
         CurrencySifreTable = FocusedId
-        ' ShowEditButton toggles the search panel item and ShowCopyButton toggles the filter row
-        ' item.
+        ' ShowEditButton toggles the search panel item, ShowCopyButton the filter row item and
+        ' ShowNewButton the add-row items.
         If ShowEditButton Then FindPanelItem.Visibility = BarItemVisibility.Always Else FindPanelItem.Visibility = BarItemVisibility.Never
         If ShowCopyButton Then AutoFilterItem.Visibility = BarItemVisibility.Always Else AutoFilterItem.Visibility = BarItemVisibility.Never
+        If ShowNewButton Then AddRowItem.Visibility = BarItemVisibility.Always Else AddRowItem.Visibility = BarItemVisibility.Never
+        AddRowMenuItem.Visible = ShowNewButton
 
     End Sub
     Dim m_EditControl As LookUpEdit
@@ -70,10 +72,11 @@ Public Class RowEditorForm
                 If dnans = System.Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' CloseEditor commits the cell being typed in. If the row then fails
-                    ' validation, nothing is saved and closing continues.
+                    ' validation or the save fails, closing is cancelled with the edits intact.
                     If GridView.UpdateCurrentRow() Then
                         ' False skips the reload, since the form is closing.
                         MsgUpdateDGSaveOrExit(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, CurrencySifreDeletedDataList) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -152,13 +155,15 @@ Public Class RowEditorForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload repopulates the grid from the database, so deletions not yet saved are
-            ' dropped.
+            ' dropped. A failed query keeps the previous rows and their pending deletions.
+            Dim table As DataTable = DataAccess2.FillDataTable(m_SelectQuery, "")
+            If table Is Nothing Then Exit Sub
             CurrencySifreDeletedDataList.Clear()
-            DataGrid.DataSource = DataAccess2.FillDataTable(m_SelectQuery, "")
+            DataGrid.DataSource = table
         Catch ex As System.Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            ' The wait form is closed even if the query throws. In that case the previous data
-            ' source stays.
+            ' The wait form is closed even if the query fails.
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -212,6 +217,7 @@ Public Class RowEditorForm
                 End If
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveRowItem.Enabled = True
         End Try
