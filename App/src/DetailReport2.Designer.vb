@@ -426,6 +426,7 @@ Partial Class DetailReport2
         Me.PageInfo.LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 14.47586!)
         Me.PageInfo.Name = "XrPageInfo1"
         Me.PageInfo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.PageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
         Me.PageInfo.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
         Me.PageInfo.StylePriority.UseTextAlignment = False
         Me.PageInfo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

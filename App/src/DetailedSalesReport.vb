@@ -283,6 +283,7 @@ Public NotInheritable Class DetailedSalesReport
         Me.PageInfo.LocationFloat = New DevExpress.Utils.PointFloat(2425.503!, 11.99999!)
         Me.PageInfo.Name = "XrPageInfo1"
         Me.PageInfo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.PageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
         Me.PageInfo.SizeF = New System.Drawing.SizeF(333.3735!, 39.89915!)
         Me.PageInfo.StylePriority.UseTextAlignment = False
         Me.PageInfo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

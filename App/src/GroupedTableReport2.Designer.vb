@@ -631,6 +631,7 @@ Partial Public NotInheritable Class GroupedTableReport2
         Me.PageInfo.LocationFloat = New DevExpress.Utils.PointFloat(1610.848!, 24.99993!)
         Me.PageInfo.Name = "PageInfo2"
         Me.PageInfo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.PageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
         Me.PageInfo.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
         Me.PageInfo.StylePriority.UseTextAlignment = False
         Me.PageInfo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

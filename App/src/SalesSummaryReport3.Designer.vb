@@ -380,6 +380,7 @@ Public NotInheritable Class SalesSummaryReport3
         Me.FooterPageInfo.LocationFloat = New DevExpress.Utils.PointFloat(2397.125!, 14.47586!)
         Me.FooterPageInfo.Name = "XrPageInfo1"
         Me.FooterPageInfo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.FooterPageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
         Me.FooterPageInfo.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
         Me.FooterPageInfo.StylePriority.UseTextAlignment = False
         Me.FooterPageInfo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
