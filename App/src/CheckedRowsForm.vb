@@ -177,7 +177,7 @@ Public NotInheritable Class CheckedRowsForm
     End Sub
 
     Private Sub ToggleLayoutItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ToggleLayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(DataView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(DataView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -246,7 +246,7 @@ Public NotInheritable Class CustomerForm
     End Sub
 
     Private Sub ExportItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExportItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.CustomerView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.CustomerView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

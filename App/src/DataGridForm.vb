@@ -162,7 +162,7 @@ Public NotInheritable Class DataGridForm
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
-        Call GridHelper.SetCustomizationVisible(GridView1, BarCheckItem5.Checked)
+        Call GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
     Private Sub BarButtonItem9_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem9.ItemClick

@@ -174,7 +174,7 @@ Public NotInheritable Class DataGridForm10
         End If
     End Sub
     Private Sub ApplyItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.GridView1, Me.MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.GridView1, True)
     End Sub
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Me.GridView1.ShowFilterEditor(Me.GridView1.Columns(1))

@@ -177,7 +177,7 @@ Public NotInheritable Class DataGridForm17
     End Sub
 
     Private Sub ApplySelectionItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.MainView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.MainView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

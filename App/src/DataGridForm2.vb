@@ -217,7 +217,7 @@ Public NotInheritable Class DataGridForm2
     End Sub
 
     Private Sub ExportItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ExportItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, SelectionModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -163,7 +163,7 @@ Public NotInheritable Class DataGridForm23
     End Sub
 
     Private Sub ExportItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

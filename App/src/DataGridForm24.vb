@@ -123,7 +123,7 @@ Public NotInheritable Class DataGridForm24
         End If
     End Sub
     Private Sub ShowHideCustomization(sender As Object, e As ItemClickEventArgs) Handles ExportItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub ApplyFilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         GridView.ShowFilterEditor(GridView.Columns(1))

@@ -152,7 +152,7 @@ Public Class DataGridForm25
     End Sub
 
     Private Sub BarButtonItem12_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem12.ItemClick
-        GridHelper.SetCustomizationVisible(GridView1, BarCheckItem7.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick

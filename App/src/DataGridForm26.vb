@@ -129,7 +129,7 @@ Public Class DataGridForm26
         End If
     End Sub
     Private Sub ClearGridColumnsItem(sender As Object, e As ItemClickEventArgs) Handles ApplyOptionItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub RefeshColumns(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 

@@ -146,7 +146,7 @@ Public NotInheritable Class DataGridForm27
         End If
     End Sub
     Private Sub showAutoFilter_Click(sender As Object, e As ItemClickEventArgs) Handles ApplyOptionsItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
     ' Tạo 1 Filter cho Col
     Private Sub showAutoFiler_Column_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

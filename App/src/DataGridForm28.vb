@@ -153,7 +153,7 @@ Public NotInheritable Class DataGridForm28
         End If
     End Sub
     Private Sub ColumnHeaderItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ColumnHeaderItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         GridView.ShowFilterEditor(GridView.Columns(1))

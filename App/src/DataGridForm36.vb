@@ -186,7 +186,7 @@ Public NotInheritable Class DataGridForm36
     End Sub
 
     Private Sub ToggleButton_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToggleButton.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeCheck.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub GridView_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs) Handles GridView.CustomDrawRowIndicator

@@ -190,7 +190,7 @@ Public NotInheritable Class DataGridForm4
 
     Private Sub ColumnChooserItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ColumnChooserItem.ItemClick
 
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
 
     End Sub
 

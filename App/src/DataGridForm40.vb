@@ -150,7 +150,7 @@ Public NotInheritable Class DataGridForm40
     End Sub
 
     Private Sub toggleItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles toggleItem.ItemClick
-        GridHelper.SetCustomizationVisible(gridView, selectionModeItem.Checked)
+        GridHelper.SetCustomizationVisible(gridView, True)
     End Sub
 
     Private Sub filterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles filterEditorItem.ItemClick

@@ -151,7 +151,7 @@ Public NotInheritable Class DataGridForm44
     End Sub
 
     Private Sub OnbiMiVis_RadkyPr1Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondaryCommandButton.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, SelectionModeCheckItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub OnbiMiGrp_RadekClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorButton.ItemClick

@@ -196,8 +196,7 @@ Public Class DataGridForm45
     End Sub
 
     Private Sub EditableItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles EditableItem.ItemClick
-        ' Visibility follows MultiSelectModeItem's state, not this button's.
-        GridHelper.SetCustomizationVisible(Me.MainGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.MainGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -163,7 +163,7 @@ Public NotInheritable Class DataGridForm5
     End Sub
 
     Private Sub LayoutItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles LayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -125,7 +125,7 @@ Public NotInheritable Class GridBrowserForm2
         End If
     End Sub
     Private Sub ApplyLayoutItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' This needs at least two columns, because index 1 is the second column.

@@ -131,9 +131,7 @@ Public NotInheritable Class GridBrowserForm3
     End Sub
 
     Private Sub ColumnChooserItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ColumnChooserItem.ItemClick
-        ' The column chooser's visibility follows the check state of MultiSelectModeItem, not that
-        ' of this item.
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -149,7 +149,7 @@ Public Class GridBrowserForm4
     End Sub
 
     Private Sub CustomizationItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles CustomizationItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.GridView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.GridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

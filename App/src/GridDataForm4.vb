@@ -130,8 +130,7 @@ Public NotInheritable Class GridDataForm4
     End Sub
 
     Private Sub biSaveLayoutColumn_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles SettingsItem.ItemClick
-        ' Visibility follows MultiSelectItem.Checked, not any state of SettingsItem.
-        GridHelper.SetCustomizationVisible(DataView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(DataView, True)
     End Sub
 
     Private Sub biAddSummar_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

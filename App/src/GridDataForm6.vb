@@ -168,7 +168,7 @@ Public NotInheritable Class GridDataForm6
     End Sub
 
     Private Sub ShowCustomization(sender As Object, e As ItemClickEventArgs) Handles GroupsButton.ItemClick
-        GridHelper.SetCustomizationVisible(Me.MainView, MultiSelectModeCheck.Checked)
+        GridHelper.SetCustomizationVisible(Me.MainView, True)
     End Sub
 
     Private Sub ShowFilter(sender As Object, e As ItemClickEventArgs) Handles FilterEditorButton.ItemClick

@@ -169,7 +169,7 @@ Partial Public NotInheritable Class GridDataForm7
     End Sub
 
     Private Sub CustomizationItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CustomizationItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, Me.MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

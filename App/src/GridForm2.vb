@@ -201,7 +201,7 @@ Public NotInheritable Class GridForm2
     End Sub
 
     Private Sub LockColumnsItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles LockColumnsItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.DataView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.DataView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -399,7 +399,7 @@ Public NotInheritable Class GridForm6
     End Sub
 
     Private Sub CustomizeColumnsBarItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CustomizeColumnsBarItem.ItemClick
-        GridHelper.SetCustomizationVisible(GrdMasterView, MultiSelectModeCheckItem.Checked)
+        GridHelper.SetCustomizationVisible(GrdMasterView, True)
     End Sub
 
     Private Sub FilterEditorBarItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorBarItem.ItemClick

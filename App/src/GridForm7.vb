@@ -210,7 +210,7 @@ Public NotInheritable Class GridForm7
 	End Sub
 
 	Private Sub FilterOptionsItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterOptionsItem.ItemClick
-		GridHelper.SetCustomizationVisible(Me.GridView, Me.MultiSelectModeItem.Checked)
+		GridHelper.SetCustomizationVisible(Me.GridView, True)
 	End Sub
 
 	Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

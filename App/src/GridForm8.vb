@@ -157,7 +157,7 @@ Public NotInheritable Class GridForm8
     End Sub
 
     Private Sub ResetLayoutItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ResetLayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub ShowFilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ShowFilterEditorItem.ItemClick

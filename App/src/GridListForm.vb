@@ -121,8 +121,7 @@ Public NotInheritable Class GridListForm
     End Sub
 
     Private Sub BarButtonItem5_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem5.ItemClick
-        ' Customization visibility follows BarCheckItem2_no_1, not the clicked item.
-        GridHelper.SetCustomizationVisible(GridView1, BarCheckItem2_no_1.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
     Private Sub SearchControl_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick

@@ -161,7 +161,7 @@ Public Class GridListForm2
     End Sub
 
     Private Sub HeaderWrapItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles HeaderWrapItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -143,8 +143,7 @@ Public NotInheritable Class GridReportForm
 
 
     Private Sub FindToolStripButton_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
-        ' Visibility follows RowSelectionItem's check state, not a state of its own.
-        GridHelper.SetCustomizationVisible(ReportGridView, RowSelectionItem.Checked)
+        GridHelper.SetCustomizationVisible(ReportGridView, True)
     End Sub
 
 

@@ -141,7 +141,7 @@ Public NotInheritable Class GridReportForm2
     End Sub
 
     Private Sub btnCustomization_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCustomization.ItemClick
-        GridHelper.SetCustomizationVisible(GridView1, MultiSelectModeBarCheckItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
     Private Sub btnFilterEditor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFilterEditor.ItemClick

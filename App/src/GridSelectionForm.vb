@@ -212,7 +212,7 @@ Public NotInheritable Class GridSelectionForm
         End If
     End Sub
     Private Sub Popupcmb_Click2(sender As Object, e As ItemClickEventArgs) Handles MenuCustomize.ItemClick
-        GridHelper.SetCustomizationVisible(GridView1, ItemCheckAll.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
     Private Sub Popupcmb_Click3(sender As Object, e As ItemClickEventArgs) Handles MenuFilterEditor.ItemClick
         GridView1.ShowFilterEditor(GridView1.Columns(1))

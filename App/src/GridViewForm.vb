@@ -174,7 +174,7 @@ Public Class GridViewForm
         End If
     End Sub
     Private Sub ViewSettingsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ViewSettingsItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(MainView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The filter editor opens on the column at index 1, which is the second column.

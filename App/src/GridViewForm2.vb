@@ -128,7 +128,7 @@ Public NotInheritable Class GridViewForm2
         End If
     End Sub
     Private Sub LayoutItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles LayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.MainGridView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.MainGridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the editor on the second column, so the view needs at least two columns.

@@ -188,7 +188,7 @@ Public Class GridViewerForm2
 
     Private Sub DetailsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DetailsItem.ItemClick
 
-        GridHelper.SetCustomizationVisible(Me.GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.GridView, True)
 
     End Sub
 

@@ -253,9 +253,7 @@ Public NotInheritable Class GridViewerForm3
         End If
     End Sub
     Private Sub CustomizeItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CustomizeItem.ItemClick
-        ' Whether the customization window is shown follows the selection mode toggle, not this
-        ' button's own state.
-        GridHelper.SetCustomizationVisible(MainView, SelectionModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The filter editor opens with the second column (index 1) preselected.

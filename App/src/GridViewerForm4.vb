@@ -181,7 +181,7 @@ Public NotInheritable Class GridViewerForm4
     End Sub
 
     Private Sub RefreshLayoutItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshLayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.MainGridView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.MainGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

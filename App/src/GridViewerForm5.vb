@@ -165,7 +165,7 @@ Public NotInheritable Class GridViewerForm5
         End If
     End Sub
     Private Sub barFilterRowClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ViewActionItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub barbtnColumnFilter_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -191,7 +191,7 @@ Public NotInheritable Class ItemGridForm3
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
-        GridHelper.SetCustomizationVisible(GridView1, BarCheckItem_MultiSelectModeControlClick_TF.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick

@@ -257,7 +257,7 @@ Public Partial NotInheritable Class ItemGridForm5
     End Sub
 
     Private Sub GridLayout_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles GridLayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainView, True)
     End Sub
 
     Private Sub barButtonFilt_erEditor_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

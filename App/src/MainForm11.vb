@@ -162,7 +162,7 @@ Public Class MainForm11
     End Sub
 
     Private Sub OtoGenislik_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem13.ItemClick
-        GridHelper.SetCustomizationVisible(GridEkranView1, btn_BarFiltre.Checked)
+        GridHelper.SetCustomizationVisible(GridEkranView1, True)
     End Sub
 
     Private Sub BarItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAktar.ItemClick

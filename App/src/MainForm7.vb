@@ -111,7 +111,7 @@ Public Class MainForm7
     End Sub
 
     Private Sub btnCustomization_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCustomization.ItemClick
-        GridHelper.SetCustomizationVisible(SchedulerGridView1, BarCheckItem5.Checked)
+        GridHelper.SetCustomizationVisible(SchedulerGridView1, True)
     End Sub
 
     Private Sub BarButtonSerachAs_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonSerachAs.ItemClick

@@ -198,7 +198,7 @@ Public NotInheritable Class MasterDetailGridForm
     End Sub
 
     Private Sub ApplyToggleItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyToggleItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.MainGridView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.MainGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

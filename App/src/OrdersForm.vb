@@ -260,7 +260,7 @@ Public NotInheritable Class OrdersForm
 
     Private Sub BarButtonItem3_Clearallcriteria(sender As Object, e As ItemClickEventArgs) Handles DisableEditingItem.ItemClick
 
-        GridHelper.SetCustomizationVisible(Me.OrdersView, Me.SelectionModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.OrdersView, True)
     End Sub
 
     Private Sub BarButtonItem7_ShowFilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

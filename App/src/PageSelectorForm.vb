@@ -222,7 +222,7 @@ Public NotInheritable Class PageSelectorForm
     End Sub
 
     Private Sub ShowFilterRowItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowFilterRowItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, SelectMultipleItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

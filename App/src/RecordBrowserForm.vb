@@ -203,8 +203,7 @@ Public NotInheritable Class RecordBrowserForm
     End Sub
 
     Private Sub FooterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FooterItem.ItemClick
-        ' The customization window follows MultiSelectModeItem, not FooterItem.
-        GridHelper.SetCustomizationVisible(RecordView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(RecordView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

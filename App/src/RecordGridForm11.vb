@@ -179,7 +179,7 @@ Partial Public NotInheritable Class RecordGridForm11
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
-        GridHelper.SetCustomizationVisible(Me.GridView2, Me.BarCheckItem3.Checked)
+        GridHelper.SetCustomizationVisible(Me.GridView2, True)
     End Sub
 
     Private Sub BarButtonItem7_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem7.ItemClick

@@ -188,7 +188,7 @@ Public NotInheritable Class RecordGridForm21
     End Sub
 
     Private Sub ApplyLayoutItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
-        GridHelper.SetCustomizationVisible(DataGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(DataGridView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -171,7 +171,7 @@ Public NotInheritable Class RecordGridForm25
     End Sub
 
     Private Sub Reset(sender As Object, e As ItemClickEventArgs) Handles BtRecordAction.ItemClick
-        GridHelper.SetCustomizationVisible(GridView, BtBarAlwaysShowHorzBar.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub Filter(sender As Object, e As ItemClickEventArgs) Handles BtRecordSearch.ItemClick
         ' Opens the filter editor on the second column of the view.

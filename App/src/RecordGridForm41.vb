@@ -161,7 +161,7 @@ Public NotInheritable Class RecordGridForm41
   End Sub
 
   Private Sub ColumnsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ColumnsItem.ItemClick
-    GridHelper.SetCustomizationVisible(GridView, SelectionModeItem.Checked)
+    GridHelper.SetCustomizationVisible(GridView, True)
   End Sub
 
   Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -153,7 +153,7 @@ Public NotInheritable Class RecordGridForm5
     End Sub
 
     Private Sub ExportItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
-        GridHelper.SetCustomizationVisible(RecordView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(RecordView, True)
 
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -168,9 +168,7 @@ Public NotInheritable Class RecordGridForm51
     End Sub
 
     Private Sub MultiSelectButton_ItemClick(sender As Object, e As ItemClickEventArgs) Handles MultiSelectButton.ItemClick
-        ' Customization visibility follows the multi-select mode check, not a separate check of
-        ' its own.
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub BarButtonItem15_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -162,7 +162,7 @@ Partial Public NotInheritable Class RecordGridForm52
         End If
     End Sub
     Private Sub subtvb_Customization(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick
-        GridHelper.SetCustomizationVisible(GridView1, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
     ''' <summary>
     ''' Mở form filter editor

@@ -217,7 +217,7 @@ Public Class RecordGridForm54
 
 
     Private Sub ZebraRowsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ZebraRowsItem.ItemClick
-        GridHelper.SetCustomizationVisible(RecordView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(RecordView, True)
     End Sub
 
 

@@ -165,7 +165,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
     End Sub
 
     Private Sub FilterRowItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterRowItem.ItemClick
-        GridHelper.SetCustomizationVisible(DataView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(DataView, True)
     End Sub
 
 

@@ -191,7 +191,7 @@ Public Class RecordListForm12
     End Sub
 
     Private Sub ApplyMultiSelectItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyMultiSelectItem.ItemClick
-        Call GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        Call GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The editor opens on the column at index 1, which is the second column.

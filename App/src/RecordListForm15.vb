@@ -168,7 +168,7 @@ Public NotInheritable Class RecordListForm15
     End Sub
 
     Private Sub barFindResults_ItemClick(sender As Object, e As ItemClickEventArgs) Handles QuickFilterItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub btnOpenFilterFieldOfEditor_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

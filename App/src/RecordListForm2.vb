@@ -145,7 +145,7 @@ Public Class RecordListForm2
     End Sub
 
     Private Sub ToggleItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ToggleItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.RecordView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.RecordView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -177,7 +177,7 @@ Public NotInheritable Class RecordListForm3
     End Sub
     Private Sub btnCustomization_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCustomization.ItemClick
 
-        GridHelper.SetCustomizationVisible(viwMain, stiShowMultiSelect.Checked)
+        GridHelper.SetCustomizationVisible(viwMain, True)
 
     End Sub
     Private Sub setFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles setFilter.ItemClick

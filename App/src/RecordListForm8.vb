@@ -173,7 +173,7 @@ Public NotInheritable Class RecordListForm8
     End Sub
 
     Private Sub SelectAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SelectAllItem.ItemClick
-        GridHelper.SetCustomizationVisible(gridView1, SelectionModeItem.Checked)
+        GridHelper.SetCustomizationVisible(gridView1, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -276,7 +276,7 @@ Public NotInheritable Class RecordPickerForm3
     End Sub
 
     Private Sub ShowSelectionItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowSelectionItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.RecordsView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.RecordsView, True)
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

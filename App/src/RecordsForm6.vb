@@ -249,8 +249,7 @@ Public NotInheritable Class RecordsForm6
     End Sub
 
     Private Sub OnShowCustomization(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles SelectAllItem.ItemClick
-        ' Whether customization is shown follows MultiSelectModeItem.Checked.
-        GridHelper.SetCustomizationVisible(GridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
 
     Private Sub OnShowFilterEditor(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -265,7 +265,7 @@ Public NotInheritable Class SelectionForm3
     End Sub
 
     Private Sub PopupMenuShowGroup(sender As Object, e As ItemClickEventArgs) Handles RowIndicatorItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.GridView, SelectionModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.GridView, True)
     End Sub
 
     Private Sub PopupShowFilterEdior(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick

@@ -464,7 +464,7 @@ CallerVerifier.GetString2(-1143174710)
     End Sub
 
     Private Sub CollapseItem_ItemClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles CollapseItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainView, True)
     End Sub
 
     Private Sub FiltreIslemi(sender As Object, e As ItemClickEventArgs) Handles FilterItem.ItemClick

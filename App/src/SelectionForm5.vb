@@ -158,7 +158,7 @@ Public NotInheritable Class SelectionForm5
     End Sub
 
     Private Sub multisel(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles EnableAppearanceButton.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub _filterEditor(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorButton.ItemClick

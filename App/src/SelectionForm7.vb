@@ -196,7 +196,7 @@ Partial Public NotInheritable Class SelectionForm7
     End Sub
 
     Private Sub AlternatingRowsItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AlternatingRowsItem.ItemClick
-        GridHelper.SetCustomizationVisible(Me.GridView, Me.MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(Me.GridView, True)
     End Sub
 
     Private Sub btnSelColumn_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick

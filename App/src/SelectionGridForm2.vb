@@ -242,7 +242,7 @@ Public NotInheritable Class SelectionGridForm2
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
     Private Sub W_B_SearchOld_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
     Private Sub W_cstm_SutunIslemleri_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         MainGridView.ShowFilterEditor(MainGridView.Columns(1))

@@ -207,7 +207,7 @@ Public NotInheritable Class TableBrowserForm
     End Sub
 
     Private Sub ToggleGridOptionItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ToggleGridOptionItem.ItemClick
-        GridHelper.SetCustomizationVisible(MainGridView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
     Private Sub ShowFilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowFilterEditorItem.ItemClick
