@@ -231,7 +231,7 @@ Public NotInheritable Class RecordsForm9
         End Try
     End Sub
     Private Sub brmAddGroupPanel_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
-        GridHelper.SetCustomizationVisible(RecordView, MultiSelectModeItem.Checked)
+        GridHelper.SetCustomizationVisible(RecordView, True)
     End Sub
     Private Sub brmSorting_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns(1) is the second column of the collection, so the grid needs at least two

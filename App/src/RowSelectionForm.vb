@@ -201,7 +201,7 @@ Public NotInheritable Class RowSelectionForm
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
-        GridHelper.SetCustomizationVisible(GridView1, BarCheckItem1.Checked)
+        GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem2.ItemClick
