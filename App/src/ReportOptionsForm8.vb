@@ -204,10 +204,10 @@ Public NotInheritable Class ReportOptionsForm8
                     If Not DetailBandCheck.Checked Then
                         Dim detailband As New DetailBand
                         detailband = report.Report.Bands.GetBandByType(GetType(DetailBand))
-                        detailband.Visible = False
+                        If detailband IsNot Nothing Then detailband.Visible = False
                         Dim gruppo As New GroupHeaderBand
                         gruppo = report.Report.Bands(BandKind.GroupHeader)
-                        gruppo.Visible = False
+                        If gruppo IsNot Nothing Then gruppo.Visible = False
                     End If
                     TranslationModule.TranslateReport(report)
                     report.ShowPreview()
