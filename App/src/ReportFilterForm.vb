@@ -218,6 +218,7 @@ Public NotInheritable Class ReportFilterForm
                 TranslationModule.TranslateReport(defaultReport)
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(defaultReport)
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -311,6 +312,7 @@ Public NotInheritable Class ReportFilterForm
                 Me.AddOwnedForm(viewer)
                 viewer.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -412,11 +414,11 @@ Public NotInheritable Class ReportFilterForm
             thirdField = GetSortField(Me.ThirdFilterCombo)
             If ((secondField.Length > 0 Or thirdField.Length > 0) And firstField.Length = 0) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If ((thirdField.Length > 0 And secondField.Length = 0)) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If firstField.Length > 0 Then
@@ -434,7 +436,7 @@ Public NotInheritable Class ReportFilterForm
             End If
 
             Return orderBy
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
