@@ -92,6 +92,7 @@ Public NotInheritable Class ReportFilterForm10
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(report)
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -147,7 +148,7 @@ Public NotInheritable Class ReportFilterForm10
             secondColumn = GetSortColumn(Me.SecondFilterCombo)
             If secondColumn.Length > 0 And firstColumn.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim clause As String
             If firstColumn.Length > 0 Then
@@ -159,7 +160,7 @@ Public NotInheritable Class ReportFilterForm10
                 clause += CallerVerifier.GetString2(-1144066343) & secondColumn & IIf(Me.SecondFilterCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             End If
             Return clause
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -231,6 +232,7 @@ Public NotInheritable Class ReportFilterForm10
                 Me.AddOwnedForm(fg)
                 fg.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
