@@ -49,9 +49,9 @@ Public NotInheritable Class ReportFilterForm12
     End Sub
 
     ''' <summary>
-    ''' Model and category each require a type, and category also requires a model. Any rejection or
-    ''' exception returns an empty string, which drops the whole type clause rather than stopping
-    ''' the query.
+    ''' Model and category each require a type, and category also requires a model. A rejection
+    ''' shows a message and cancels the run. Any other exception returns an empty string, which
+    ''' drops the whole type clause.
     ''' </summary>
     Private Function BuildTypeFilter() As String
 
@@ -68,12 +68,12 @@ Public NotInheritable Class ReportFilterForm12
 
             If (modelValue.Length > 0 Or categoryValue.Length > 0) And typeValue.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If categoryValue.Length > 0 And modelValue.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If typeValue.Length > 0 Then
@@ -92,7 +92,7 @@ Public NotInheritable Class ReportFilterForm12
 
             Return w
 
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
 
@@ -227,6 +227,7 @@ Public NotInheritable Class ReportFilterForm12
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(report)
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             'Mostra errore
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -260,6 +261,7 @@ Public NotInheritable Class ReportFilterForm12
                 f.Show()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             'Mostra errore
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
