@@ -55,10 +55,10 @@ Public Class ReportFilterForm18
 
             If (s2.Length > 0 Or s3.Length > 0) And sqla.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Sie müssen Debitor auswählen"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             ElseIf s3.Length > 0 And s2.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Sie müssen Debitor auswählen"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             Dim sql1 As String
@@ -77,7 +77,7 @@ Public Class ReportFilterForm18
             End If
 
             Return sql1
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
         End Try
         Return String.Empty
     End Function
@@ -330,6 +330,7 @@ Public Class ReportFilterForm18
                 TranslationModule.TranslateReport(listing)
                 listing.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -357,6 +358,7 @@ Public Class ReportFilterForm18
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
