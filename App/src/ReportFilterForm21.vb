@@ -258,6 +258,7 @@ Public NotInheritable Class ReportFilterForm21
                 TranslationModule.TranslateReport(ReportFatture)
                 ReportFatture.ShowPreview()
             End If
+        Catch exc As OperationCanceledException
         Catch exc As Exception
             XtraMessageBox.Show(exc.Message.ToString, TranslationModule.Translate("msg_attenzione"), System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -351,8 +352,8 @@ Public NotInheritable Class ReportFilterForm21
 
     ''' <summary>
     ''' The three type slots must be filled in order. Using the second or third without the first,
-    ''' or the third without the second, shows an error and returns empty. An empty first slot or
-    ''' any exception also returns empty, which leaves the query with no type filter.
+    ''' or the third without the second, shows an error and cancels the run. An empty first slot or
+    ''' any other exception returns empty, which leaves the query with no type filter.
     ''' </summary>
     Private Function BuildTypeFilter() As String
         Try
@@ -367,12 +368,12 @@ Public NotInheritable Class ReportFilterForm21
 
             If (secondType.Length > 0 Or thirdType.Length > 0) And firstType.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate("msg_attenzione"), System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If thirdType.Length > 0 And secondType.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate("msg_attenzione"), System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If firstType.Length > 0 Then
@@ -385,7 +386,7 @@ Public NotInheritable Class ReportFilterForm21
             If thirdType.Length > 0 Then filter += "" & thirdType & IIf(ThirdIncludeCheck.Checked, "", "")
 
             Return filter
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
