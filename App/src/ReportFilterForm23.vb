@@ -150,6 +150,7 @@ Public Class ReportFilterForm23
             End If
 
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
 
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -195,8 +196,8 @@ Public Class ReportFilterForm23
 
     ''' <summary>
     ''' The three slots form a chain: slot 2 needs slot 1, and slot 3 needs slot 2. A broken chain
-    ''' shows a message and returns an empty string, so the report runs without this filter. Any
-    ''' exception also yields an empty string.
+    ''' shows a message and cancels the run, so no report is shown. Any other exception yields an
+    ''' empty string.
     ''' </summary>
     Private Function GetFilterQuery() As String
 
@@ -216,10 +217,10 @@ Public Class ReportFilterForm23
 
             If (lieferadressePLZ.Length > 0 Or start_ort.Length > 0) And lieferadresse.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Was auch immer du versucht hast... Es hat nicht funktioniert! Fette thunfische bauen unzerstörbare hefte vor 2000 pornos an kraftwerken."), TranslationModule.Translate("Zugriff verweigert!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             ElseIf start_ort.Length > 0 And lieferadressePLZ.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Was auch immer du versucht hast... Es hat nicht funktioniert! Fette thunfische bauen unzerstörbare hefte vor 2000 pornos an kraftwerken."), TranslationModule.Translate("Zugriff verweigert!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If lieferadresse.Length > 0 Then
@@ -238,7 +239,7 @@ Public Class ReportFilterForm23
 
             Return Query
 
-        Catch ex1 As Exception
+        Catch ex1 As Exception When Not TypeOf ex1 Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
