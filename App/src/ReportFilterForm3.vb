@@ -46,12 +46,12 @@ Public Class ReportFilterForm3
 
             If (campo1.Length > 0 Or campo2.Length > 0) And campo.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Definisci criterio di ordinamento"), TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If campo2.Length > 0 And campo1.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Definisci criterio di ordinamento"), TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If campo.Length > 0 Then
@@ -71,7 +71,7 @@ Public Class ReportFilterForm3
 
             Return rigatotale
 
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -180,6 +180,7 @@ Public Class ReportFilterForm3
                 MyReport.ShowPreview()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show("errore:" & ex.Message.ToString, TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -203,6 +204,7 @@ Public Class ReportFilterForm3
                 Me.AddOwnedForm(F)
                 F.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show("errore:" & ex.Message.ToString, TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
