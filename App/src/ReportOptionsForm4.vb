@@ -120,6 +120,7 @@ Public NotInheritable Class ReportOptionsForm4
                 TranslationModule.TranslateReport(rep)
                 rep.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Finally
@@ -433,7 +434,7 @@ Public NotInheritable Class ReportOptionsForm4
 
     ''' <summary>
     ''' Returns an empty string when no sort is chosen, or on any error. Choosing a grouping without
-    ''' a sort shows a message and also returns empty.
+    ''' a sort shows a message and cancels the run.
     ''' </summary>
     Private Function SearchCriteria() As String
         Try
@@ -444,7 +445,7 @@ Public NotInheritable Class ReportOptionsForm4
 
             If sTextEdit.Length > 0 And sChecked.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             Dim CmeSearchCriteriaNewVar As String
@@ -462,7 +463,7 @@ Public NotInheritable Class ReportOptionsForm4
                 CmeSearchCriteriaNewVar += CallerVerifier.GetString2(-1144066343) & sTextEdit & IIf(GroupByCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             End If
             Return CmeSearchCriteriaNewVar
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
 
@@ -533,6 +534,7 @@ Public NotInheritable Class ReportOptionsForm4
                 Me.AddOwnedForm(viewer)
                 viewer.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString)
         Finally
