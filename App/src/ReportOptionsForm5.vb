@@ -101,6 +101,7 @@ Public NotInheritable Class ReportOptionsForm5
                 TranslationModule.TranslateReport(ReportName1)
                 ReportName1.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -169,14 +170,13 @@ Public NotInheritable Class ReportOptionsForm5
             Dim strStati_Lavor As String = String.Empty
             strStati_Anad = IN_statoSeparato(PrimaryFieldCombo)
             strStati_Lavor = IN_statoSeparato(SecondaryFieldCombo)
-            ' A secondary state without a primary one warns the user and adds nothing to the
-            ' query.
+            ' A secondary state without a primary one warns the user and cancels the run.
             If strStati_Lavor.Length > 0 And strStati_Anad.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Scegliere lo stato dell'anagrafica oppure reimpostaore al passo iniziale"), TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim sQueryReturn As String
-            ' With no primary state the whole clause is empty, so the secondary state is ignored.
+            ' With no primary state the whole clause is empty.
             If strStati_Anad.Length > 0 Then
                 sQueryReturn = " per Anagrafiche con oggetto in condizione: " & strStati_Anad _
                 & IIf(PrimarySortCheck.Checked, " compresi ", " non compresi ")
@@ -189,7 +189,7 @@ Public NotInheritable Class ReportOptionsForm5
                 & IIf(SecondarySortCheck.Checked, " compresi ", " non compresi ")
             End If
             Return sQueryReturn
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
@@ -259,6 +259,7 @@ Public NotInheritable Class ReportOptionsForm5
                 Me.AddOwnedForm(stampa)
                 stampa.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
