@@ -159,6 +159,7 @@ Public NotInheritable Class ReportParametersForm4
                 End If
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -270,8 +271,8 @@ Public NotInheritable Class ReportParametersForm4
     ''' <summary>
     ''' SecondCombo gives the primary sort field and SecondCheck its direction. FirstCombo gives the
     ''' secondary field and FirstCheck its direction. A secondary field without a primary one shows
-    ''' an error and returns empty, which means no sorting. addPrefix is True when the result is
-    ''' embedded in a query text.
+    ''' an error and cancels the run. addPrefix is True when the result is embedded in a query
+    ''' text.
     ''' </summary>
     Private Function BuildSortExpression(addPrefix As Boolean) As String
 
@@ -284,7 +285,7 @@ Public NotInheritable Class ReportParametersForm4
 
             If secondField.Length > 0 And firstField.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate("Bilgilendirme"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             Dim sortText As String
@@ -300,7 +301,7 @@ Public NotInheritable Class ReportParametersForm4
 
             Return sortText
 
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             Return String.Empty
         End Try
@@ -401,6 +402,7 @@ Public NotInheritable Class ReportParametersForm4
                 frmdf.Show()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
