@@ -222,6 +222,7 @@ Public NotInheritable Class ReportParametersForm6
                 MainMenuHelper.WriteLog(11, TranslationModule.Translate(CallerVerifier.GetString2(-1142196493)))
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -296,7 +297,7 @@ Public NotInheritable Class ReportParametersForm6
             DB.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), CallerVerifier.GetString2(-1144106252)).Copy)
             Return DB
 
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return Nothing
         End Try
@@ -358,7 +359,7 @@ Public NotInheritable Class ReportParametersForm6
             DB.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), CallerVerifier.GetString2(-1144106252)).Copy)
 
             Return DB
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return Nothing
         End Try
@@ -406,6 +407,7 @@ Public NotInheritable Class ReportParametersForm6
                 myXtraForm.Show()
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -613,12 +615,12 @@ Public NotInheritable Class ReportParametersForm6
 
             If (sortFirst.Length > 0 Or sortSecond.Length > 0) And sortMain.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If sortSecond.Length > 0 And sortFirst.Length = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If sortMain.Length > 0 Then
@@ -636,7 +638,7 @@ Public NotInheritable Class ReportParametersForm6
             End If
 
             Return orderBy
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
 
@@ -785,6 +787,7 @@ Public NotInheritable Class ReportParametersForm6
                 DevExpress.XtraReports.UI.XtraReportPreviewExtensions.ShowPreview(rpt)
             End If
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
