@@ -245,6 +245,7 @@ Public NotInheritable Class ReportParametersForm9
             End If
 
 
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -322,17 +323,16 @@ Public NotInheritable Class ReportParametersForm9
             sTipoTerziario = Me.getOrderValue(ThirdFilterCombo)
 
             ' Sort levels must be filled in order. A secondary or third level without a primary
-            ' shows an error, and nothing is appended after the command, though the search still
-            ' runs.
+            ' shows an error and cancels the search.
             If (sTipoSecondario.Length > 0 Or sTipoTerziario.Length > 0) And sTipo.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             ' A third level without a secondary is refused the same way.
             If sTipoTerziario.Length > 0 And sTipoSecondario.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If sTipo.Length > 0 Then
@@ -347,7 +347,7 @@ Public NotInheritable Class ReportParametersForm9
             If sTipoTerziario.Length > 0 Then sChoose = CStr(sChoose + (CallerVerifier.GetString2(-1144066343) & sTipoTerziario & IIf(Me.ThirdFilterCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))))
 
             Return sChoose
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
