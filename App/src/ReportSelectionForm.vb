@@ -110,6 +110,7 @@ Public NotInheritable Class ReportSelectionForm
                 TranslationModule.TranslateReport(listingReport)
                 listingReport.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -152,11 +153,11 @@ Public NotInheritable Class ReportSelectionForm
             Dim orderByPriceType As String = String.Empty
             oOrderBy = GetSortColumn(FirstCombo)
             orderByPriceType = GetSortColumn(FilterCombo)
-            ' A second sort key without a first is refused: the user sees an error and no ordering
-            ' text is returned.
+            ' A second sort key without a first is refused: the user sees an error and the run is
+            ' cancelled.
             If orderByPriceType.Length > 0 And oOrderBy.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim sOrderBy As String
             If oOrderBy.Length > 0 Then
@@ -169,7 +170,7 @@ Public NotInheritable Class ReportSelectionForm
                 sOrderBy += CallerVerifier.GetString2(-1144066343) & orderByPriceType & IIf(SecondCheckBox.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
             End If
             Return sOrderBy
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
         End Try
         Return String.Empty
 
@@ -221,6 +222,7 @@ Public NotInheritable Class ReportSelectionForm
                 Me.AddOwnedForm(gridForm)
                 gridForm.Show()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
