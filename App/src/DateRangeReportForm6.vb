@@ -528,16 +528,15 @@ Public NotInheritable Class DateRangeReportForm6
             ucuncu = deger(CmbFilterThree)
 
             ' Sort fields must be filled in order: a second needs a first, and a third needs a
-            ' second. On a violation the message shows and an empty string comes back, so the
-            ' query still runs, only unsorted.
+            ' second. On a violation the message shows and the run is cancelled.
             If (ikinci.Length > 0 Or ucuncu.Length > 0) And birinci.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen En Az 1 Adet Kontrol Ediciyi Seçmelisiniz."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If ucuncu.Length > 0 And ikinci.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen En Az 1 Adet Kontrol Ediciyi Seçmelisiniz."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             ' Checked means descending. For example, a first field ALAN1 unchecked and a second
@@ -553,7 +552,7 @@ Public NotInheritable Class DateRangeReportForm6
 
             Return sonuc
 
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
 
             Return String.Empty
 
