@@ -173,11 +173,6 @@ Public NotInheritable Class ReportOptionsForm8
 
             End If
 
-            If (GetFilterSubquery(SecondFilterCombo).Length > 0 And GetFilterSubquery(FirstFilterCombo).Length = 0) Or (GetFilterSubquery(ThirdFilterCombo).Length > 0 And GetFilterSubquery(SecondFilterCombo).Length = 0) Then
-                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
-            End If
-
             Dim dt As New DataTable
             Dim command As String
 
@@ -237,6 +232,7 @@ Public NotInheritable Class ReportOptionsForm8
                 TranslationModule.TranslateReport(rp)
                 rp.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -368,11 +364,11 @@ Public NotInheritable Class ReportOptionsForm8
 
             If (whereColST.Length > 0 Or whereColTG.Length > 0) And whereColCF.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If whereColTG.Length > 0 And whereColST.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
 
             If whereColCF.Length > 0 Then
@@ -390,7 +386,7 @@ Public NotInheritable Class ReportOptionsForm8
             End If
 
             Return WHEREFINALE
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
