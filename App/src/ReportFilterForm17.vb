@@ -11,7 +11,6 @@ Public NotInheritable Class ReportFilterForm17
     Private selectedProductCount As Integer
     Private filterValues As New List(Of String)
     Private connectionsMode As Boolean
-    Private attributeFilterError As Boolean
 
     Sub New(Optional products As String = "", Optional fromDateEdit As DateEdit = Nothing,
         Optional toDateEdit As DateEdit = Nothing, Optional showConnections As Boolean = False)
@@ -143,9 +142,7 @@ Public NotInheritable Class ReportFilterForm17
             End If
 
             Dim table As DataTable = New DataTable
-            Dim query As String = BuildExportQuery()
-            If attributeFilterError Then Return
-            table = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144192324))
+            table = DataAccess2.FillDataTable(BuildExportQuery(), CallerVerifier.GetString2(-1144192324))
             Dim reportData As New DataSet
             reportData.Tables.Add(table.Copy)
             reportData.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), CallerVerifier.GetString2(-1144106252)).Copy)
@@ -169,6 +166,7 @@ Public NotInheritable Class ReportFilterForm17
                 TranslationModule.TranslateReport(summary)
                 summary.ShowPreview()
             End If
+        Catch ex As OperationCanceledException
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -228,7 +226,6 @@ Public NotInheritable Class ReportFilterForm17
     End Function
 
     Private Function BuildAttributeFilter() As String
-        attributeFilterError = False
         Try
             Dim manufacturer As String = String.Empty
             Dim vendor As String = String.Empty
@@ -241,13 +238,11 @@ Public NotInheritable Class ReportFilterForm17
             brand = AppHelper.EscapeQuotes(brand.Replace(CallerVerifier.GetString2(-1144105735), TranslationModule.Translate(CallerVerifier.GetString2(-1144102471))))
             If (vendor.Length > 0 Or brand.Length > 0) And manufacturer.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                attributeFilterError = True
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             If brand.Length > 0 And vendor.Length = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                attributeFilterError = True
-                Return String.Empty
+                Throw New OperationCanceledException()
             End If
             Dim filter As String
             If manufacturer.Length > 0 Then
@@ -265,7 +260,7 @@ Public NotInheritable Class ReportFilterForm17
                                                    CallerVerifier.GetString2(-1144148659))
             End If
             Return filter
-        Catch
+        Catch ex As Exception When Not TypeOf ex Is OperationCanceledException
             Return String.Empty
         End Try
     End Function
