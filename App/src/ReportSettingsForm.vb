@@ -152,17 +152,12 @@ Public NotInheritable Class ReportSettingsForm
         If ItemsCombo.Properties.Items.Count = rcIndex Then Return True Else Return False
     End Function
     Private Function codiceFilter() As String
-        Dim codes As New List(Of String)
-        For Each s As String In Convert.ToString(ItemsCombo.EditValue).Split(","c)
-            If s.Trim.Length > 0 Then codes.Add("'" & s.Trim.Replace("'", "''") & "'")
-        Next
-        If codes.Count = 0 Then Return " AND 1 = 0"
-        Return " AND codice IN (" & String.Join(", ", codes) & ")"
+        Return " AND codice IN (" & AppHelper.QuoteCommaSeparatedValues(AppHelper.EscapeQuotes(CStr(ItemsCombo.EditValue))) & ")"
     End Function
     ''' <summary>
     ''' Both branches apply the same filters. Local mode puts orientation and CSV after the range
     ''' and adds no ordering. The other mode sorts by codice. Checked values go into the IN list
-    ''' quoted, and when none is checked no row matches.
+    ''' quoted, and when none is checked the list holds one empty code.
     ''' </summary>
     Private Function sqlSelect() As String
         'Seleziona item generale o per linea
