@@ -237,7 +237,6 @@ Public Class ReportFilterForm18
                                 dtr1("") = False
                             End If
 
-                            daReader.Close()
                         End If
                         Finally
                             daReader.Close()
@@ -285,7 +284,6 @@ Public Class ReportFilterForm18
                                 dtr2("") = False
                             End If
 
-                            oleReader.Close()
                         End If
                         Finally
                             oleReader.Close()
