@@ -236,7 +236,7 @@ Public NotInheritable Class SalesOrderReport
         '
         'SeventhBoundCell
         '
-        Me.SeventhBoundCell.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "rptDummy.Layanan", "XrLable4Text")})
+        Me.SeventhBoundCell.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "rptDummy.Layanan", "{0:n0}")})
         Me.SeventhBoundCell.Dpi = 254.0!
         Me.SeventhBoundCell.Name = "lblNamaGudang"
         Me.SeventhBoundCell.StylePriority.UseTextAlignment = False
@@ -251,7 +251,7 @@ Public NotInheritable Class SalesOrderReport
         '
         Me.RightTotalLabel.BackColor = System.Drawing.Color.LightGray
         Me.RightTotalLabel.Borders = DevExpress.XtraPrinting.BorderSide.All
-        Me.RightTotalLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.AmountParameter, "Text", "XrLable4Text")})
+        Me.RightTotalLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.AmountParameter, "Text", "{0:n0}")})
         Me.RightTotalLabel.Dpi = 254.0!
         Me.RightTotalLabel.Font = New System.Drawing.Font("Arial", 12.0!)
         Me.RightTotalLabel.LocationFloat = New DevExpress.Utils.PointFloat(2544.774!, 44.97925!)
@@ -338,7 +338,7 @@ Public NotInheritable Class SalesOrderReport
         Me.HeaderTotalLabel.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n0}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.HeaderTotalLabel.Summary = XrSummary4
         Me.HeaderTotalLabel.Text = "XrLabel9"
         Me.HeaderTotalLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -541,7 +541,7 @@ Public NotInheritable Class SalesOrderReport
         Me.PageDateLabel.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n0}"
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PageDateLabel.Summary = XrSummary5
         Me.PageDateLabel.Text = "XrLabel10"
         Me.PageDateLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -563,7 +563,7 @@ Public NotInheritable Class SalesOrderReport
         Me.FooterFirstLabel.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n0}"
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterFirstLabel.Summary = XrSummary6
         Me.FooterFirstLabel.Text = "XrLabel11"
         Me.FooterFirstLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
