@@ -267,6 +267,7 @@ Public NotInheritable Class SalesPoster
          Dim qt As Decimal = 1
          Dim stxID As Integer = 0
          Dim movID As Integer = 0
+         Dim postedIds As New List(Of Integer)
 
          Try
             ' vato and dino are read once, outside the transaction, and are given to every header.
@@ -477,12 +478,12 @@ Public NotInheritable Class SalesPoster
                            er = stv.ExecuteScalar
                            If er > 0 Then
                               If har Then
-                                 ' The value passed here is voctimes after the increment at 277,
-                                 ' which is one past the number just given to the document. With a
-                                 ' stored 41, the document gets 42 and 43 is passed here. This
+                                 ' The value passed here is voctimes less the increment at 277,
+                                 ' which is the number just given to the document. With a
+                                 ' stored 41, the document gets 42 and 42 is passed here. This
                                  ' runs once per sale line, so the last pass leaves the highest
                                  ' value.
-                                 attp = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+                                 attp = CallerVerifier.GetString2(-1144510890) & (voctimes - 1).ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
                                  stc.CommandText = attp
                                  stc.ExecuteNonQuery()
                               End If
@@ -505,10 +506,10 @@ Public NotInheritable Class SalesPoster
                               attp = CallerVerifier.GetString2(-1142158361) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
                               stc.CommandText = attp
                               stc.ExecuteNonQuery()
-                              DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              attp = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
                               stc.CommandText = attp
                               stc.ExecuteNonQuery()
-                              DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              attp = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
                               stc.CommandText = attp
                               stc.ExecuteNonQuery()
 
@@ -626,7 +627,7 @@ Public NotInheritable Class SalesPoster
                            ' Runs once per sale line, after all of that line's dtE lines, with
                            ' vono already one past the number just used.
                            If abouc Then
-                              attp = CallerVerifier.GetString2(-1144510890) & vono.ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+                              attp = CallerVerifier.GetString2(-1144510890) & (vono - 1).ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
                               stc.CommandText = attp
                               stc.ExecuteNonQuery()
                            End If
@@ -646,10 +647,10 @@ Public NotInheritable Class SalesPoster
                            attp = CallerVerifier.GetString2(-1142158361) & movID.ToString & CallerVerifier.GetString2(-1144100262)
                            stc.CommandText = attp
                            stc.ExecuteNonQuery()
-                           DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           attp = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
                            stc.CommandText = attp
                            stc.ExecuteNonQuery()
-                           DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           attp = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
                            stc.CommandText = attp
                            stc.ExecuteNonQuery()
 
@@ -696,6 +697,8 @@ Public NotInheritable Class SalesPoster
 
                         ' Adds one message per sale line; these are shown only after Commit.
                         lstx.Add(lstg)
+                        postedIds.Add(stxID)
+                        postedIds.Add(movID)
                      Next
 
                      ' A single Commit covers every pair in the batch. Every early Return above
@@ -711,12 +714,14 @@ Public NotInheritable Class SalesPoster
                      ' its message.
                      trans.Rollback()
                      GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1144519290) & ex.Message.ToString, 10000)
+                     Return
                   End Try
                Catch ex As Exception
                   ' Reached for exceptions raised while the commands and parameters are being
                   ' prepared, before the loop's own handler applies.
                   trans.Rollback()
                   GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1143555349) & ex.Message.ToString, 10000)
+                  Return
                Finally
                   ' Runs on every exit from the Try at 214, including the Return after each
                   ' Rollback.
@@ -885,7 +890,7 @@ Public NotInheritable Class SalesPoster
                            er = st1.ExecuteScalar
                            If er > 0 Then
                               If har Then
-                                 attp = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+                                 attp = CallerVerifier.GetString2(-1144510890) & (voctimes - 1).ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
                                  st1e.CommandText = attp
                                  st1e.ExecuteNonQuery()
                               End If
@@ -1014,7 +1019,7 @@ Public NotInheritable Class SalesPoster
                            Next
 
                            If abouc Then
-                              attp = CallerVerifier.GetString2(-1144510890) & vono.ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+                              attp = CallerVerifier.GetString2(-1144510890) & (vono - 1).ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
                               st1e.CommandText = attp
                               st1e.ExecuteNonQuery()
                            End If
@@ -1091,6 +1096,8 @@ Public NotInheritable Class SalesPoster
                         st1e.ExecuteNonQuery()
 
                         lstx.Add(lstg)
+                        postedIds.Add(stxID)
+                        postedIds.Add(movID)
                      Next
 
                      ' One Commit for the whole batch, as at 513.
@@ -1103,10 +1110,12 @@ Public NotInheritable Class SalesPoster
                   Catch ex As Exception
                      trans.Rollback()
                      GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1144519290) & ex.Message.ToString, 10000)
+                     Return
                   End Try
                Catch ex As Exception
                   trans.Rollback()
                   GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1143555349) & ex.Message.ToString, 10000)
+                  Return
                Finally
                   con1.Close()
                   con1.Dispose()
@@ -1124,17 +1133,19 @@ Public NotInheritable Class SalesPoster
             End If
 
             ' This step runs after the transaction block has ended. A missing setting yields
-            ' False, which is never equal to 1, so nothing is sent. stxID and movID hold the ids
-            ' of the last sale line processed; with an empty dtB both are still 0.
+            ' False, which is never equal to 1, so nothing is sent. postedIds holds the ids of
+            ' every pair posted in the batch; with an empty dtB it is empty.
             If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144289295), False) = 1 Then
                ' An OnlineStoreType of 1 uses RemoteSync; every other value goes to
                ' WooCommerceSync.
                If DatabaseHelper.OnlineStoreType = 1 Then
-                  RemoteSync.UploadRows(stxID, 0, True)
-                  RemoteSync.UploadRows(movID, 0, True)
+                  For Each pid As Integer In postedIds
+                     RemoteSync.UploadRows(pid, 0, True)
+                  Next
                Else
-                  WooCommerceSync.UpdateQuantityAsync(stxID, 0, True, 0)
-                  WooCommerceSync.UpdateQuantityAsync(movID, 0, True, 0)
+                  For Each pid As Integer In postedIds
+                     WooCommerceSync.UpdateQuantityAsync(pid, 0, True, 0)
+                  Next
                End If
             End If
          Catch ex As Exception
@@ -1471,9 +1482,8 @@ Public NotInheritable Class SalesPoster
                            qt = rw(CallerVerifier.GetString2(-1144126548)) / 1
                            rowG.BeginEdit()
                            ' Stores this line's quantity on its product row so the second loop can
-                           ' read it back at 1370. When two sale lines share a product, the later
-                           ' quantity overwrites the earlier one, and both passes of the second
-                           ' loop use that later value.
+                           ' read it back at 1370. When two sale lines share a product, the second
+                           ' loop stores each line's own quantity again before reading it.
                            rowG(CallerVerifier.GetString2(-1142156052)) = qt
                            rowG.EndEdit()
                            wid = CInt(rw(CallerVerifier.GetString2(-1144315611)))
@@ -1522,8 +1532,8 @@ Public NotInheritable Class SalesPoster
                         Next
 
                         If har Then
-                           ' Unlike at 333, the value passed here is the number the single
-                           ' document received, because this method never increments voctimes.
+                           ' As at 333, the value passed here is the number the single
+                           ' document received; this method never increments voctimes.
                            ' With a stored 41, the document gets 42 and 42 is passed here.
                            attp = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
                            stc.CommandText = attp
@@ -1545,10 +1555,10 @@ Public NotInheritable Class SalesPoster
                         attp = CallerVerifier.GetString2(-1142158361) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
                         stc.CommandText = attp
                         stc.ExecuteNonQuery()
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        attp = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
                         stc.CommandText = attp
                         stc.ExecuteNonQuery()
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        attp = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
                         stc.CommandText = attp
                         stc.ExecuteNonQuery()
 
@@ -1622,6 +1632,7 @@ Public NotInheritable Class SalesPoster
                               Return
                            End If
                            wid = CInt(rw(CallerVerifier.GetString2(-1144315611)))
+                           rowG(CallerVerifier.GetString2(-1142156052)) = rw(CallerVerifier.GetString2(-1144126548)) / 1
                            ' The filter is reset for each sale line. The dtE rows that match the
                            ' product become lines of the single second document.
                            dv.RowFilter = CallerVerifier.GetString2(-1142157353) & wid & CallerVerifier.GetString2(-1144100262)
@@ -1686,10 +1697,10 @@ Public NotInheritable Class SalesPoster
                         attp = CallerVerifier.GetString2(-1142158361) & movID.ToString & CallerVerifier.GetString2(-1144100262)
                         stc.CommandText = attp
                         stc.ExecuteNonQuery()
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        attp = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
                         stc.CommandText = attp
                         stc.ExecuteNonQuery()
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        attp = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
                         stc.CommandText = attp
                         stc.ExecuteNonQuery()
 
@@ -1743,10 +1754,12 @@ Public NotInheritable Class SalesPoster
                   Catch ex As Exception
                      trans.Rollback()
                      GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1144519290) & ex.Message.ToString, 10000)
+                     Return
                   End Try
                Catch ex As Exception
                   trans.Rollback()
                   GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1143555349) & ex.Message.ToString, 10000)
+                  Return
                Finally
                   myConn.Close()
                   myConn.Dispose()
@@ -2031,6 +2044,7 @@ Public NotInheritable Class SalesPoster
                               Return
                            End If
                            wid = CInt(rw(CallerVerifier.GetString2(-1144315611)))
+                           rowG(CallerVerifier.GetString2(-1142156052)) = rw(CallerVerifier.GetString2(-1144126548)) / 1
                            dv.RowFilter = CallerVerifier.GetString2(-1142157353) & wid & CallerVerifier.GetString2(-1144100262)
                            For Each drv As DataRowView In dv
                               wid = CInt(drv(CallerVerifier.GetString2(-1144853677)))
@@ -2154,10 +2168,12 @@ Public NotInheritable Class SalesPoster
                   Catch ex As Exception
                      trans.Rollback()
                      GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1144519290) & ex.Message.ToString, 10000)
+                     Return
                   End Try
                Catch ex As Exception
                   trans.Rollback()
                   GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1143555349) & ex.Message.ToString, 10000)
+                  Return
                Finally
                   con1.Close()
                   con1.Dispose()
