@@ -252,7 +252,7 @@ Partial Class SalesReport2
         Me.SumLabel3.StylePriority.UseFont = False
         Me.SumLabel3.StylePriority.UseTextAlignment = False
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SumLabel3.Summary = XrSummary3
         Me.SumLabel3.Text = "XrLabel1"
         Me.SumLabel3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -283,7 +283,7 @@ Partial Class SalesReport2
         Me.SumLabel2.StylePriority.UseFont = False
         Me.SumLabel2.StylePriority.UseTextAlignment = False
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SumLabel2.Summary = XrSummary4
         Me.SumLabel2.Text = "DescriptionLabel"
         Me.SumLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -307,7 +307,7 @@ Partial Class SalesReport2
         Me.SumLabel1.StylePriority.UseFont = False
         Me.SumLabel1.StylePriority.UseTextAlignment = False
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SumLabel1.Summary = XrSummary5
         Me.SumLabel1.Text = "CustomerLabel"
         Me.SumLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
