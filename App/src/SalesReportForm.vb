@@ -55,11 +55,12 @@ Public NotInheritable Class SalesReportForm
         Try
             ' Closed in Finally so a failed query does not leave the wait form open.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' Both bounds are inclusive and come from the editors' displayed text, which is
-            ' formatted to the minute (dd/MM/yyyy HH:mm). Newest rows come first, ties ordered by
+            ' Both bounds use the editors' display format, which is to the minute
+            ' (dd/MM/yyyy HH:mm); the end bound is the next minute, exclusive, so the whole
+            ' final minute is included. Newest rows come first, ties ordered by
             ' sid. The query text passes through the shared DataAccess.ControlTypeName, which
             ' GetMinDate and GetMaxDate also overwrite, so read it only right after assignment.
-            DataAccess.ControlTypeName = "SELECT * FROM `__cnc` WHERE `num1`='" & MainMenuHelper.BuildDisplayText("", "FNumber", MainMenuHelper.DefaultFlag, String.Empty) & "' AND `check1`='甲方' AND `dateadd` >='" & AppHelper.FormatQuotedDate(StartDate.Text) & "' AND `dateadd`<='" & AppHelper.FormatQuotedDate(EndDate.Text) & "' ORDER BY dateadd DESC,sid ASC" '降序
+            DataAccess.ControlTypeName = "SELECT * FROM `__cnc` WHERE `num1`='" & MainMenuHelper.BuildDisplayText("", "FNumber", MainMenuHelper.DefaultFlag, String.Empty) & "' AND `check1`='甲方' AND `dateadd` >='" & AppHelper.FormatQuotedDate(StartDate.Text) & "' AND `dateadd`<'" & AppHelper.FormatQuotedDate(EndDate.Properties.DisplayFormat.GetDisplayText(EndDate.DateTime.AddMinutes(1))) & "' ORDER BY dateadd DESC,sid ASC" '降序
             PivotGrid.DataSource = DataAccess2.FillDataTableWithFallback(DataAccess.ControlTypeName, "")
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -128,8 +129,8 @@ Public NotInheritable Class SalesReportForm
     End Sub
     Private Sub ExportItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
         Try
-            ' The chosen ValueEditItem entry is passed as the encoding option; export errors are
-            ' swallowed without a message.
+            ' The chosen ValueEditItem entry is passed as the encoding option; ExportPivotGrid
+            ' shows export errors itself.
             GridHelper.ExportPivotGrid(PivotGrid, CStr(ValueEditItem.EditValue), False) '编码格式改变
         Catch
         End Try
@@ -256,23 +257,25 @@ Public NotInheritable Class SalesReportForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The column header shows the chosen grouping name.
             PivotGridField9.Caption = CStr(GroupingCombo.EditValue)
-            ' Cleared first so only the first option keeps a DateTime value format.
+            ' Cleared first so only the day and hour options keep a DateTime value format.
             PivotGridField9.ValueFormat.FormatType = DevExpress.Utils.FormatType.None
             ' Each option is compared with its translated text, so the combo items must hold the
             ' same translated strings. A value matching no branch leaves the previous
             ' GroupInterval in place, with FormatType already reset to None.
             If GroupingCombo.EditValue = TranslationModule.Translate("整年") Then
+                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
+            ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整月") Then
+                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateMonth
+            ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整周") Then
+                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateWeekOfYear
+            ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整日") Then
                 PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.Date
                 PivotGridField9.ValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-                PivotGridField9.ValueFormat.FormatString = "dd/MM/yyyy HH:mm"
-            ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整月") Then
-                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateWeekOfYear
-            ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整周") Then
-                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateMonth
-            ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整日") Then
-                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateQuarter
+                PivotGridField9.ValueFormat.FormatString = "dd/MM/yyyy"
             ElseIf GroupingCombo.EditValue = TranslationModule.Translate("整小时") Then
-                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
+                PivotGridField9.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateHour
+                PivotGridField9.ValueFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+                PivotGridField9.ValueFormat.FormatString = "dd/MM/yyyy HH:mm"
             End If
         Catch
         Finally

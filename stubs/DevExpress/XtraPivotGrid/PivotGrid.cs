@@ -19,7 +19,7 @@ using DevExpress.XtraGrid.Views.Base;
 namespace DevExpress.XtraPivotGrid
 {
     public enum PivotArea { RowArea, ColumnArea, FilterArea, DataArea }
-    public enum PivotGroupInterval { Default, Date, DateDay, DateDayOfWeek, DateDayOfYear, DateWeekOfMonth, DateWeekOfYear, DateMonth, DateQuarter, DateYear, YearAge, MonthAge, WeekAge, DayAge, Alphabetical, Numeric, Hour, Custom }
+    public enum PivotGroupInterval { Default, Date, DateDay, DateDayOfWeek, DateDayOfYear, DateWeekOfMonth, DateWeekOfYear, DateMonth, DateQuarter, DateYear, YearAge, MonthAge, WeekAge, DayAge, Alphabetical, Numeric, Hour, DateHour, Custom }
 
     public class PivotGridField : Component
     {
@@ -63,6 +63,7 @@ namespace DevExpress.XtraPivotGrid
                 case PivotGroupInterval.DateMonth: return d.Month;
                 case PivotGroupInterval.DateQuarter: return (d.Month - 1) / 3 + 1;
                 case PivotGroupInterval.DateYear: return d.Year;
+                case PivotGroupInterval.DateHour: return d.Date.AddHours(d.Hour);
                 default: return value;
             }
         }
