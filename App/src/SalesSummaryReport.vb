@@ -329,7 +329,7 @@ Public NotInheritable Class SalesSummaryReport
         Me.SummaryLabel1.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:N2}"
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel1.Summary = XrSummary3
         Me.SummaryLabel1.Text = "XrLabel40"
         Me.SummaryLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -353,7 +353,7 @@ Public NotInheritable Class SalesSummaryReport
         Me.SummaryLabel2.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:N2}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel2.Summary = XrSummary4
         Me.SummaryLabel2.Text = "XrLabel369"
         Me.SummaryLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -377,7 +377,7 @@ Public NotInheritable Class SalesSummaryReport
         Me.AmountLabel.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:N2}"
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.AmountLabel.Summary = XrSummary5
         Me.AmountLabel.Text = "XrLabel9"
         Me.AmountLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -401,7 +401,7 @@ Public NotInheritable Class SalesSummaryReport
         Me.AverageLabel.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:N2}"
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.AverageLabel.Summary = XrSummary6
         Me.AverageLabel.Text = "XrLabel13"
         Me.AverageLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -436,7 +436,7 @@ Public NotInheritable Class SalesSummaryReport
         Me.CountLabel.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:N2}"
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.CountLabel.Summary = XrSummary7
         Me.CountLabel.Text = "XrLabel11"
         Me.CountLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
