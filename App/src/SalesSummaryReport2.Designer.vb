@@ -110,7 +110,7 @@ Partial Class SalesSummaryReport2
         Me.SummaryLabel.StylePriority.UseFont = False
         Me.SummaryLabel.StylePriority.UseTextAlignment = False
         XrSummary1.IgnoreNullValues = True
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel.Summary = XrSummary1
         Me.SummaryLabel.Text = "xraLabel10"
         Me.SummaryLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -283,7 +283,7 @@ Partial Class SalesSummaryReport2
         Me.FooterLabel2.StylePriority.UseFont = False
         Me.FooterLabel2.StylePriority.UseTextAlignment = False
         XrSummary2.IgnoreNullValues = True
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterLabel2.Summary = XrSummary2
         Me.FooterLabel2.Text = "lbl_Site_Order_Currency_3"
         Me.FooterLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -307,7 +307,7 @@ Partial Class SalesSummaryReport2
         Me.FooterLabel3.StylePriority.UseFont = False
         Me.FooterLabel3.StylePriority.UseTextAlignment = False
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterLabel3.Summary = XrSummary3
         Me.FooterLabel3.Text = "lbl_Site_Order_Currency_2"
         Me.FooterLabel3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -475,7 +475,7 @@ Partial Class SalesSummaryReport2
         Me.PageInfo.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
         Me.PageInfo.StylePriority.UseTextAlignment = False
         Me.PageInfo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.PageInfo.TextFormatString = "{0:d/m/yyyy}"
+        Me.PageInfo.TextFormatString = "{0} / {1}"
         '
         'ComputedField
         '
@@ -545,7 +545,7 @@ Partial Class SalesSummaryReport2
         '
         Me.GroupHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.GroupLabel1, Me.GroupLabel2, Me.HeaderTable})
         Me.GroupHeader.Dpi = 254.0!
-        Me.GroupHeader.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("] Is Null And [PK_Order_ID] Is Null", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
+        Me.GroupHeader.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("co_supplier", DevExpress.XtraReports.UI.XRColumnSortOrder.Ascending)})
         Me.GroupHeader.HeightF = 254.0!
         Me.GroupHeader.Name = "GroupHeader2"
         '
