@@ -119,7 +119,7 @@ Public NotInheritable Class SalesSummaryReport3
         Me.DetailSummaryCell.Dpi = 254.0!
         Me.DetailSummaryCell.Name = "TableCell37"
         Me.DetailSummaryCell.StylePriority.UseTextAlignment = False
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.DetailSummaryCell.Summary = XrSummary1
         Me.DetailSummaryCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -550,7 +550,7 @@ Public NotInheritable Class SalesSummaryReport3
         Me.ReportFooterLabel4.StylePriority.UseTextAlignment = False
         XrSummary32.FormatString = "{0:n2}"
         XrSummary32.IgnoreNullValues = True
-        XrSummary32.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary32.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportFooterLabel4.Summary = XrSummary32
         Me.ReportFooterLabel4.Text = "XrLabel41"
         Me.ReportFooterLabel4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -570,7 +570,7 @@ Public NotInheritable Class SalesSummaryReport3
         Me.ReportFooterLabel5.StylePriority.UseTextAlignment = False
         XrSummary33.FormatString = "{0:n2}"
         XrSummary33.IgnoreNullValues = True
-        XrSummary33.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary33.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportFooterLabel5.Summary = XrSummary33
         Me.ReportFooterLabel5.Text = "xrlabel5"
         Me.ReportFooterLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -590,7 +590,7 @@ Public NotInheritable Class SalesSummaryReport3
         Me.ReportFooterLabel3.StylePriority.UseTextAlignment = False
         XrSummary34.FormatString = "{0:n2}"
         XrSummary34.IgnoreNullValues = True
-        XrSummary34.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary34.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportFooterLabel3.Summary = XrSummary34
         Me.ReportFooterLabel3.Text = "XrLabel26"
         Me.ReportFooterLabel3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -610,7 +610,7 @@ Public NotInheritable Class SalesSummaryReport3
         Me.ReportFooterLabel1.StylePriority.UseTextAlignment = False
         XrSummary35.FormatString = "{0:n2}"
         XrSummary35.IgnoreNullValues = True
-        XrSummary35.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary35.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportFooterLabel1.Summary = XrSummary35
         Me.ReportFooterLabel1.Text = "XrLabel20"
         Me.ReportFooterLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
