@@ -121,21 +121,27 @@ Public NotInheritable Class SelectionForm
             ' made in both loops.
             If DataAccess.IsDirty Then
                 Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, selectQuery, True)
-                If dr.HasRows = True Then
-                    Do While dr.Read
-                        ProcessingState.AddCheckButtonWithText(PageFlow, CStr(dr("sstext")), FormatLine(CStr(dr("ssproperty")), editCharLength, CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CDec(dr("ssprice"))), CStr(dr("ssdiscountvalue")), itemFontSize, itemColumn, itemRowHeight, AddressOf PromoButton_Click, itemColumnEscape, itemFontStyle, itemFontColor, itemBackColor, CStr(dr("ssimagelist")), 7, Nothing)
-                    Loop
-                End If
-                dr.Close()
+                Try
+                    If dr.HasRows = True Then
+                        Do While dr.Read
+                            ProcessingState.AddCheckButtonWithText(PageFlow, CStr(dr("sstext")), FormatLine(CStr(dr("ssproperty")), editCharLength, CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CDec(dr("ssprice"))), CStr(dr("ssdiscountvalue")), itemFontSize, itemColumn, itemRowHeight, AddressOf PromoButton_Click, itemColumnEscape, itemFontStyle, itemFontColor, itemBackColor, CStr(dr("ssimagelist")), 7, Nothing)
+                        Loop
+                    End If
+                Finally
+                    dr.Close()
+                End Try
                 dr = Nothing
             Else
                 Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, selectQuery, True)
-                If dr.HasRows = True Then
-                    Do While dr.Read
-                        ProcessingState.AddCheckButtonWithText(PageFlow, CStr(dr("sstext")), FormatLine(CStr(dr("ssproperty")), editCharLength, CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CDec(dr("ssprice"))), CStr(dr("ssdiscountvalue")), itemFontSize, itemColumn, itemRowHeight, AddressOf PromoButton_Click, itemColumnEscape, itemFontStyle, itemFontColor, itemBackColor, CStr(dr("ssimagelist")), 7, Nothing)
-                    Loop
-                End If
-                dr.Close()
+                Try
+                    If dr.HasRows = True Then
+                        Do While dr.Read
+                            ProcessingState.AddCheckButtonWithText(PageFlow, CStr(dr("sstext")), FormatLine(CStr(dr("ssproperty")), editCharLength, CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CDec(dr("ssprice"))), CStr(dr("ssdiscountvalue")), itemFontSize, itemColumn, itemRowHeight, AddressOf PromoButton_Click, itemColumnEscape, itemFontStyle, itemFontColor, itemBackColor, CStr(dr("ssimagelist")), 7, Nothing)
+                        Loop
+                    End If
+                Finally
+                    dr.Close()
+                End Try
                 dr = Nothing
             End If
         Catch ex As System.Exception
@@ -181,14 +187,14 @@ Public NotInheritable Class SelectionForm
         End Try
     End Sub
     Private Sub ApplySelectedPromoCodes()
-        Dim dr As SqlClient.SqlDataReader
-        Dim ora As OleDb.OleDbDataReader
+        Dim dr As SqlClient.SqlDataReader = Nothing
+        Dim ora As OleDb.OleDbDataReader = Nothing
         Dim id As String = String.Empty
         Dim sql As String
         Try
             For Each c As CheckButton In PageFlow.Controls
                 If c.Checked Then
-                    id &= c.Name & "¤"
+                    id &= c.Name & ","
                 End If
             Next
 
@@ -198,7 +204,7 @@ Public NotInheritable Class SelectionForm
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("üÊÞÜüÊÚÒÞÊéÞÏürI.è."), 10000)
                 Exit Sub
             End If
-            ' Drops the separator left after the last name, so one checked name "12¤" becomes
+            ' Drops the separator left after the last name, so one checked name "12," becomes
             ' "12"; the length check above guarantees there is a character to drop.
             id = id.Substring(0, id.Length - 1)
             ' The checked button names go straight into the IN list, so each Name must already be
@@ -237,6 +243,9 @@ Public NotInheritable Class SelectionForm
         Catch ex As System.Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Δiáiì×î»Ü
 ãìçü"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If ora IsNot Nothing Then ora.Close()
         End Try
     End Sub
     Private Sub AcceptSimpleButton_Click(sender As Object, e As EventArgs) Handles AcceptSimpleButton.Click
