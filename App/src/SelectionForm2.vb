@@ -57,24 +57,30 @@ Public Class SelectionForm2
             ' source differs.
             If DataAccess.IsDirty = True Then
                 Dim reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, listQuery, True)
-                If reader.HasRows Then
-                    Do While reader.Read
-                        ' Each row adds one check button. Its Tag must convert to Integer, because
-                        ' the click handler and the totalling both read it with CInt.
-                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
-                    Loop
-                End If
-                reader.Close()
-                reader = Nothing
+                Try
+                    If reader.HasRows Then
+                        Do While reader.Read
+                            ' Each row adds one check button. Its Tag must convert to Integer, because
+                            ' the click handler and the totalling both read it with CInt.
+                            ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                        Loop
+                    End If
+                Finally
+                    reader.Close()
+                    reader = Nothing
+                End Try
             Else
                 Dim reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, listQuery, True)
-                If reader.HasRows Then
-                    Do While reader.Read
-                        ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
-                    Loop
-                End If
-                reader.Close()
-                reader = Nothing
+                Try
+                    If reader.HasRows Then
+                        Do While reader.Read
+                            ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                        Loop
+                    End If
+                Finally
+                    reader.Close()
+                    reader = Nothing
+                End Try
             End If
 
         Catch ex As Exception
