@@ -179,7 +179,7 @@ Public NotInheritable Class SelectionForm5
     Private Sub weditArmed(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
 
         If MultiSelectModeItem.Checked = True Then
-            MultiSelectModeItem.Caption = TranslationModule.Translate("Auto filter")
+            MultiSelectModeItem.Caption = TranslationModule.Translate("Row select")
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
             MultiSelectModeItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144307604))
