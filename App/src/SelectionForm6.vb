@@ -65,8 +65,8 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
                 Me.FiledLookUp.Tag = "" & DataAccess.FormatLabelText("FiledLookUp", "'SO'", False) & ""
                 GridHelper.BindLookUpFromFile(FiledLookUp, CStr(FiledLookUp.Tag), "ValueField", "", "SO DATE", False, 12)
                 DocIdEdit.Text = ""
-                Me.UserGroupLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue("SO_USER_GROUP", DBNull.Value) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue("SO_USER_GROUP", DBNull.Value))
-                Me.FiledLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue("SO_FILED", DBNull.Value) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue("SO_FILED", DBNull.Value))
+                Me.UserGroupLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue("SO_USER_GROUP", 0) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue("SO_USER_GROUP", DBNull.Value))
+                Me.FiledLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue("SO_FILED", 0) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue("SO_FILED", DBNull.Value))
                 Me.FromNameLookUp.Tag = "" + TranslationModule.Translate("") + "" + TranslationModule.Translate("") + "" + TranslationModule.Translate("") + "" + TranslationModule.Translate("") + ""
                 GridHelper.BindLookUpFromFile(FromNameLookUp, CStr(FromNameLookUp.Tag), "ValueField", "Document", String.Empty, False, 12)
                 Me.LabelLookUp.Tag = "" & DataAccess.FormatLabelText("", "'SO'", False) & ""
@@ -223,7 +223,7 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
                                     itemView = itemTable.DefaultView
                                     attachmentRowId = 0
                                     detailCount = 0
-                                    itemView.RowFilter = "SO='" + soNo.ToString + "')"
+                                    itemView.RowFilter = "SO='" + soNo.ToString + "'"
                                     For Each sqlItemRow In itemView
                                         If sqlItemRow("stkCode").ToString.Length > 0 Then
                                             If sqlItemRow("SdOrder_Item").ToString.Contains("") Then
@@ -378,7 +378,7 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
                                     itemView = itemTable.DefaultView
                                     attachmentRowId = 0
                                     detailCount = 0
-                                    itemView.RowFilter = "SO='" + soNo.ToString + "')"
+                                    itemView.RowFilter = "SO='" + soNo.ToString + "'"
                                     For Each oleItemRow In itemView
                                         If oleItemRow("stkCode").ToString.Length > 0 Then
                                             detailCount = detailCount + 1
@@ -466,15 +466,15 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
             command.CommandText = "SELECT SERIALNO FROM " + tableName + " WITH (Nolock) WHERE " + filterField + "='" + AppHelper.EscapeQuotes(filterValue) + "'"
             Dim serialNo As Integer = CInt(command.ExecuteScalar)
             If serialNo > 0 Then Return CStr(serialNo)
-            DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "'" + inputText + "')"
+            DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "', '" + AppHelper.EscapeQuotes(inputText) + "', '" + AppHelper.EscapeQuotes(rowNo) + "')"
             command.CommandText = DataAccess.ControlTypeName
             command.ExecuteScalar()
             command.CommandText = "SELECT [SERIALNO]=@@Identity"
             serialNo = CInt(command.ExecuteScalar)
             Return CStr(serialNo)
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Send Delivery Order"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return String.Empty
+            ' The caller's Catch rolls the transaction back and shows the error.
+            Throw
         End Try
     End Function
 
@@ -486,15 +486,15 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
             command.CommandText = "SELECT SERIALNO FROM " + tableName + " WITH (Nolock) WHERE " + filterField + "='" + AppHelper.EscapeQuotes(filterValue) + "'"
             Dim serialNo As Integer = CInt(command.ExecuteScalar)
             If serialNo > 0 Then Return CStr(serialNo)
-            DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "'" + inputText + "')"
+            DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "', '" + AppHelper.EscapeQuotes(inputText) + "', '" + AppHelper.EscapeQuotes(rowNo) + "')"
             command.CommandText = DataAccess.ControlTypeName
             command.ExecuteScalar()
             command.CommandText = "SELECT [SERIALNO]=LAST_INSERT_ID()"
             serialNo = CInt(command.ExecuteScalar)
             Return CStr(serialNo)
         Catch ex As Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Send Delivery Order"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return String.Empty
+            ' The caller's Catch rolls the transaction back and shows the error.
+            Throw
         End Try
     End Function
 
