@@ -272,7 +272,7 @@ Partial Public NotInheritable Class SelectionForm7
             Dim _return As String = String.Empty
             Dim fProcesado As String
             For i As Integer = 0 To Me.GridView.DataRowCount - 1
-                fProcesado = limpiaPedido(GridView.GetRowCellValue(i, CallerVerifier.GetString2(-1144184595)))
+                fProcesado = limpiaPedido(Convert.ToString(GridView.GetRowCellValue(i, CallerVerifier.GetString2(-1144184595))))
 
                 If fProcesado.Length > 0 Then
                     _return = _return & fProcesado & CallerVerifier.GetString2(-1144066343)
@@ -464,7 +464,7 @@ Partial Public NotInheritable Class SelectionForm7
             For i As Integer = 0 To Me.GridView.DataRowCount - 1
 
                 If Me.GridView.GetRowCellValue(i, cWhich) = True Then
-                    Dim fProcesado As String = limpiaPedido(GridView.GetRowCellValue(i, CallerVerifier.GetString2(-1144184595)))
+                    Dim fProcesado As String = limpiaPedido(Convert.ToString(GridView.GetRowCellValue(i, CallerVerifier.GetString2(-1144184595))))
 
                     If fProcesado.Length > 0 Then
                         _return = _return & fProcesado & CallerVerifier.GetString2(-1144066343)
@@ -515,8 +515,7 @@ Partial Public NotInheritable Class SelectionForm7
 
     ''' <summary>
     ''' Appends the ticked numbers to the field instead of replacing it, adding a separator first
-    ''' only when the field already has text. With nothing ticked, a non-empty field still gets that
-    ''' separator.
+    ''' only when the field already has text and at least one number is appended.
     ''' </summary>
     Private Sub FormularioSelCol_Closed(sender As Object, e As System.EventArgs) Handles AppendMenuItem.Click
         ' Commits a tick still open in the cell editor; without it the last click would not be
@@ -524,10 +523,11 @@ Partial Public NotInheritable Class SelectionForm7
         Me.GridView.CloseEditor()
 
         If (Not Me.RegistroObj Is Nothing) Then
-            If (Me.RegistroObj.Text.Length > 0) Then
-                Me.RegistroObj.Text = Me.RegistroObj.Text & CallerVerifier.GetString2(-1144066343) & Me.listaSelColumnas()
+            Dim lista As String = Me.listaSelColumnas()
+            If (Me.RegistroObj.Text.Length > 0 AndAlso lista.Length > 0) Then
+                Me.RegistroObj.Text = Me.RegistroObj.Text & CallerVerifier.GetString2(-1144066343) & lista
             Else
-                Me.RegistroObj.Text = Me.RegistroObj.Text & Me.listaSelColumnas()
+                Me.RegistroObj.Text = Me.RegistroObj.Text & lista
             End If
         End If
         Me.Close()
