@@ -277,6 +277,7 @@ Public NotInheritable Class SelectionGridForm2
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             L_Set()
+            UpdateSelectionCount(-1, False)
         Catch
 
         Finally
@@ -535,10 +536,11 @@ Public NotInheritable Class SelectionGridForm2
         Try
             If AppHelper.IsNullOrEmptyValue(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End If
             ' An owned form already open is activated instead of opening another.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208788)) Then
-                ' The key column is converted with CInt. An empty key throws here and the catch
+                ' The key column is converted with CInt. A non-numeric key throws here and the catch
                 ' shows the error as an alert.
                 Dim recordForm As RecordGridForm53 = New RecordGridForm53(CallerVerifier.GetString2(-1144101327), CStr(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144246832)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144101327)))))
                 Me.AddOwnedForm(recordForm)
@@ -553,6 +555,7 @@ Public NotInheritable Class SelectionGridForm2
         Try
             If AppHelper.IsNullOrEmptyValue(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208847)) Then
                 Dim recordForm As RecordGridForm42 = New RecordGridForm42(CallerVerifier.GetString2(-1144101327), CStr(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144246832)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144101327)))))
@@ -568,6 +571,7 @@ Public NotInheritable Class SelectionGridForm2
         Try
             If AppHelper.IsNullOrEmptyValue(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End If
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208407)) Then
                 Dim imageForm As ProductImageForm = New ProductImageForm(CallerVerifier.GetString2(-1144208395), CStr(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144246832)))), CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, CInt(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144101327)))))
@@ -687,12 +691,14 @@ Public NotInheritable Class SelectionGridForm2
 
         Try
             If ToggleImageItem.Checked Then
+                Dim oldImage As Image = TryCast(ImageEditItem.EditValue, Image)
                 If Not AppHelper.IsNullOrEmptyValue(MainGridView.GetRowCellValue(e.FocusedRowHandle, CallerVerifier.GetString2(-1143204013))) Then
                     ' Image.FromFile keeps the file open for as long as the image object lives.
                     ImageEditItem.EditValue = Image.FromFile(CStr(MainGridView.GetRowCellValue(e.FocusedRowHandle, CallerVerifier.GetString2(-1143204013))))
                 Else
                     ImageEditItem.EditValue = Nothing
                 End If
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         Catch
         End Try
