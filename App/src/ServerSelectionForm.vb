@@ -43,32 +43,35 @@ Public NotInheritable Class ServerSelectionForm
     Public Function ListRegistrySqlInstances() As List(Of String)
         ' The 64-bit view lets a 32-bit process read SQL Server keys without WOW6432Node
         ' redirection.
-        Dim reg64 As RegistryKey = RegistryKey.OpenBaseKey(RegistryHive.LocalMachine, RegistryView.Registry64)
-        Dim subKey As RegistryKey = reg64.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server\Instance Names\SQL")
-        Dim listValueName As New List(Of String)
-        ' With no SQL Server installed, subKey is Nothing and this line throws; the Load handler
-        ' swallows it.
-        Dim servers() As String = subKey.GetValueNames
-        For Each instance As String In servers
-            ' For example, machine "PC1" and instance "SQLEXPRESS" give "PC1\SQLEXPRESS".
-            listValueName.Add(Environment.MachineName & "\" & instance)
-            Console.WriteLine("Instance: {0} ", instance)
-            Dim version As String = subKey.GetValue(instance).ToString()
-            Console.WriteLine("Version: {0}", version)
-            Dim servername As String = String.Format("SOFTWARE\Microsoft\Microsoft SQL Server\{0}\MSSQLServer\SuperSocketNetLib\", version)
-            Dim snl As RegistryKey = reg64.OpenSubKey(servername, False)
-            If Not snl Is Nothing Then
-                ' The protocol settings are only written to the console and never change the
-                ' result.
-                Dim tcpip As String = snl.GetValue("TcpIp").ToString()
-                Dim namedpipe As String = snl.GetValue("np").ToString()
-                Dim sharedmemory As String = snl.GetValue("sm").ToString()
-                Console.WriteLine("Protocols - TcpIp: {0}", tcpip)
-                Console.WriteLine("Protocols - Shared Memory: {0}", sharedmemory)
-                Console.WriteLine("Protocols - Named Pipe: {0}", namedpipe)
-            End If
-        Next
-        Return listValueName
+        Using reg64 As RegistryKey = RegistryKey.OpenBaseKey(RegistryHive.LocalMachine, RegistryView.Registry64)
+            Using subKey As RegistryKey = reg64.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server\Instance Names\SQL")
+                Dim listValueName As New List(Of String)
+                ' With no SQL Server installed, subKey is Nothing and this line throws; the Load handler
+                ' swallows it.
+                Dim servers() As String = subKey.GetValueNames
+                For Each instance As String In servers
+                    ' For example, machine "PC1" and instance "SQLEXPRESS" give "PC1\SQLEXPRESS".
+                    listValueName.Add(Environment.MachineName & "\" & instance)
+                    Console.WriteLine("Instance: {0} ", instance)
+                    Dim version As String = subKey.GetValue(instance).ToString()
+                    Console.WriteLine("Version: {0}", version)
+                    Dim servername As String = String.Format("SOFTWARE\Microsoft\Microsoft SQL Server\{0}\MSSQLServer\SuperSocketNetLib\", version)
+                    Using snl As RegistryKey = reg64.OpenSubKey(servername, False)
+                        If Not snl Is Nothing Then
+                            ' The protocol settings are only written to the console and never change the
+                            ' result.
+                            Dim tcpip As String = snl.GetValue("TcpIp").ToString()
+                            Dim namedpipe As String = snl.GetValue("np").ToString()
+                            Dim sharedmemory As String = snl.GetValue("sm").ToString()
+                            Console.WriteLine("Protocols - TcpIp: {0}", tcpip)
+                            Console.WriteLine("Protocols - Shared Memory: {0}", sharedmemory)
+                            Console.WriteLine("Protocols - Named Pipe: {0}", namedpipe)
+                        End If
+                    End Using
+                Next
+                Return listValueName
+            End Using
+        End Using
     End Function
 
     Private Sub SelectButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectButton.Click
