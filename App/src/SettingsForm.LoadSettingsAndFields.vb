@@ -150,6 +150,7 @@ Partial Public NotInheritable Class SettingsForm
                 SecondContactEdit().EditValue = String.Empty
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -181,6 +182,7 @@ Partial Public NotInheritable Class SettingsForm
                 DataAccess.BindLookUpFromQuery(ThemeLookUp(), CStr(ThemeLookUp().Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144272350), _connectionString, String.Empty, False, 12)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
