@@ -70,8 +70,6 @@ Public Class SettingsForm11
                                     "ValueLit",
                                     True, True)
 
-            LoadSettings(True)
-
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(INFORMATION), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
