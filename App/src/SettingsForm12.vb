@@ -146,6 +146,8 @@ Public NotInheritable Class SettingsForm12
             Dim resultGrid As RecordBrowserForm = New RecordBrowserForm(table, 700, 600, CallerVerifier.GetString2(-1143524869), Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
             Me.AddOwnedForm(resultGrid)
             resultGrid.ShowDialog()
+            Me.RemoveOwnedForm(resultGrid)
+            resultGrid.Dispose()
             ' Values are taken only when FormLauncher.CurrentRow holds a row after the dialog
             ' closes. A DBNull cell fails in CStr and lands in the handler.
             If FormLauncher.CurrentRow IsNot Nothing Then
@@ -196,6 +198,8 @@ Public NotInheritable Class SettingsForm12
             Dim browser As RecordBrowserForm = New RecordBrowserForm(table, 1024, 728, CallerVerifier.GetString2(-1143535732), Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
             Me.AddOwnedForm(browser)
             browser.ShowDialog()
+            Me.RemoveOwnedForm(browser)
+            browser.Dispose()
             If FormLauncher.CurrentRow IsNot Nothing Then
                 Me.PaymentMeansCombo.Text = CStr(FormLauncher.CurrentRow(CallerVerifier.GetString2(-1144101327)))
             End If
