@@ -78,11 +78,10 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059553))
-                    ' EditValue.ToString() throws a NullReferenceException when EditValue is
-                    ' Nothing, and that exception ends up in the empty Catch below. Fields read
-                    ' with CStr behave differently, because CStr returns Nothing for a Nothing
-                    ' value instead of throwing.
-                    Writer.WriteString(OptionTextEdit1.EditValue.ToString())
+                    ' Convert.ToString gives an empty string when EditValue is Nothing, so the
+                    ' element is still closed. Fields read with CStr behave similarly, because
+                    ' CStr returns Nothing for a Nothing value instead of throwing.
+                    Writer.WriteString(Convert.ToString(OptionTextEdit1.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -90,7 +89,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059602))
-                    Writer.WriteString(ReportTextBox.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(ReportTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -98,7 +97,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059529))
-                    Writer.WriteString(GetTwentyFirstTextEdit.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(GetTwentyFirstTextEdit.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -106,7 +105,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059581))
-                    Writer.WriteString(OptionTextEdit2.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(OptionTextEdit2.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -444,7 +443,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059588))
-                    Writer.WriteString(TitleTextBox2.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(TitleTextBox2.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -452,7 +451,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143059647))
-                    Writer.WriteString(NameTextBox.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(NameTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2113,7 +2112,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067703))
-                    Writer.WriteString(TooltipTextBox.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(TooltipTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2121,7 +2120,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143067694))
-                    Writer.WriteString(HintTextBox.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(HintTextBox.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2217,7 +2216,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069776))
-                    Writer.WriteString(OptionTextEdit29.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(OptionTextEdit29.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
@@ -2225,7 +2224,7 @@ Partial Public NotInheritable Class SettingsForm2
 
                 Try
                     Writer.WriteStartElement(CallerVerifier.GetString2(-1143069797))
-                    Writer.WriteString(OptionTextEdit30.EditValue.ToString())
+                    Writer.WriteString(Convert.ToString(OptionTextEdit30.EditValue))
                     Writer.WriteEndElement()
                 Catch ex As Exception
 
